@@ -1,0 +1,151 @@
+Imports System.IO
+
+Partial Public Class arBarcodeA4
+    Private lngCurrentItem As Integer
+    Private lngItemCntr As Integer
+    Private lngTotalItems As Integer
+    Private lngRptTicTac As Integer
+
+    ''' <summary>
+    ''' Runs once for each label FetchData allows, and fills it from grid row lngCurrentItem - 1,
+    ''' since lngCurrentItem is 1-based.
+    ''' </summary>
+    Private Sub Detail1_Format(sender As Object, e As EventArgs) Handles Detail1.Format
+        Barcode1.Text = CStr(frmBarcodeMain.dgvItems.Rows(lngCurrentItem - 1).Cells(0).Value)
+        txtProductName.Text = CStr(frmBarcodeMain.dgvItems.Rows(lngCurrentItem - 1).Cells(1).Value)
+        ' Cell 2 must convert to Double; for example, 3.5 prints as "Price: 3.50 €".
+        txtPriceCash.Text = "Price: " & Format(CDbl(frmBarcodeMain.dgvItems.Rows(lngCurrentItem - 1).Cells(2).Value), "0.00") & " €"
+
+        If Support.AppFlags.IsQuietMode Then
+            lblDemo.Text = "DEMO"
+            lblDemo.Visible = True
+        Else
+            lblDemo.Visible = False
+        End If
+
+        'each row is printed as many times as its quantity says
+        lngItemCntr = lngItemCntr - 1
+        ' lngItemCntr holds the copies of the current row still to print. With quantities 2 and 3,
+        ' the labels come out A, A, B, B, B. Quantities are assumed to be at least 1.
+        If lngItemCntr = 0 Then
+            lngCurrentItem = lngCurrentItem + 1
+            ' After the last row's final copy, lngCurrentItem passes RowCount, and this guard
+            ' stops a read beyond the grid.
+            If lngCurrentItem <= frmBarcodeMain.dgvItems.RowCount Then
+                lngItemCntr = CInt(frmBarcodeMain.dgvItems.Rows(lngCurrentItem - 1).Cells(3).Value)
+            End If
+        End If
+
+        If File.Exists(Support.DatabaseModule.MessageText & Support.RecordStore.Defaults.LogoFile) Then
+            If frmBarcodeMain.chkShowLogo.Checked Then
+                Picture1.Image = Image.FromFile(Support.DatabaseModule.MessageText & Support.RecordStore.Defaults.LogoFile)
+                Picture1.SizeMode = DataDynamics.ActiveReports.SizeModes.Zoom
+                Picture1.Visible = True
+            Else
+                Picture1.Visible = False
+                ' The barcode's full-width position is set again here because the same controls
+                ' are reused for every label.
+                Barcode1.Left = 0.0625!
+                Barcode1.Width = 3.625!
+            End If
+        Else
+            Picture1.Visible = False
+            Barcode1.Left = 0.0625!
+            Barcode1.Width = 3.625!
+        End If
+    End Sub
+
+    Private Sub ActiveReport_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
+        Dim intRow As Integer
+        Dim mySettings As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
+
+        mySettings.Margins.Left = 0.21!
+        mySettings.Margins.Top = 0.1!
+        mySettings.Margins.Bottom = 0.0!
+        mySettings.Margins.Right = 0.0!
+
+        mySettings.Orientation = DataDynamics.ActiveReports.Document.PageOrientation.Portrait
+        mySettings.PaperKind = System.Drawing.Printing.PaperKind.Letter
+
+        With frmBarcodeMain
+            Select Case .cboLetterSize.SelectedIndex
+                Case 0
+                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
+                Case 1
+                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
+                Case 2
+                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
+            End Select
+
+            Select Case .cboIncludeLabels.SelectedIndex
+                Case 0
+                    Shape1.Visible = True
+                    Exit Select
+                Case 1
+                    Shape1.Visible = True
+                    Shape1.LineStyle = DataDynamics.ActiveReports.LineStyle.Solid
+                    Exit Select
+                Case 2
+                    Shape1.Visible = False
+                    Shape1.LineStyle = DataDynamics.ActiveReports.LineStyle.Transparent
+                    Exit Select
+            End Select
+
+            Select Case .cboLabelType.SelectedIndex
+                Case 0
+                    Shape1.Style = DataDynamics.ActiveReports.ShapeType.RoundRect
+                    Exit Select
+                Case 1
+                    Shape1.Style = DataDynamics.ActiveReports.ShapeType.Rectangle
+                    Exit Select
+            End Select
+        End With
+        'There are many different items on this page,
+        'so we clear the text boxes first.
+        Barcode1.Text = ""
+        txtProductName.Text = ""
+        txtPriceCash.Text = ""
+        lblDemo.Text = ""
+
+        'total number of labels is the sum of the quantities
+        lngTotalItems = 0
+        ' Cell 3 of each row is its quantity, so the total here is the number of labels FetchData
+        ' will allow.
+        For intRow = 0 To frmBarcodeMain.dgvItems.RowCount - 1
+            lngTotalItems = CInt(lngTotalItems + frmBarcodeMain.dgvItems.Rows(intRow).Cells(3).Value)
+        Next
+        ' Reads row 0, so the grid needs at least one row before the report starts.
+        lngItemCntr = CInt(frmBarcodeMain.dgvItems.Rows(0).Cells(3).Value)
+        lngCurrentItem = 1
+
+    End Sub
+
+    Private Sub ActiveReport_FetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
+        'Each call of this event handler adds one label.
+        'When we pass beyond the total labels,
+        'the report is complete.
+        lngRptTicTac = lngRptTicTac + 1
+        ' The first call beyond lngTotalItems ends the report, so 5 labels need 6 calls.
+        If lngRptTicTac > lngTotalItems Then
+            e.EOF = True
+        Else
+            e.EOF = False
+        End If
+
+    End Sub
+
+    Private Sub Report_ClearData()
+        Picture1.Visible = False
+        txtProductName.Visible = False
+        txtPriceCash.Visible = False
+        Shape1.Visible = False
+    End Sub
+
+    Private Sub Report_ShowData()
+        Picture1.Visible = True
+        txtProductName.Visible = True
+        txtPriceCash.Visible = True
+        Shape1.Visible = True
+    End Sub
+
+End Class

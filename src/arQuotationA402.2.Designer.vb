@@ -1,0 +1,70 @@
+Partial Public Class arQuotationA402
+
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    Private WithEvents QuotationTextBox01 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationTextBox02 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationTextBox03 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationPicture01 As DataDynamics.ActiveReports.Picture
+    Private WithEvents QuotationLabel01 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel02 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox04 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationTextBox05 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationTextBox06 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationTextBox07 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationTextBox08 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationTextBox09 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationShape01 As DataDynamics.ActiveReports.Shape
+    Private WithEvents QuotationTextBox10 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationShape02 As DataDynamics.ActiveReports.Shape
+    Private WithEvents QuotationLabel03 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel04 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel05 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox11 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel06 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox12 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel07 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox13 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationShape03 As DataDynamics.ActiveReports.Shape
+    Private WithEvents QuotationTextBox14 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel08 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel09 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox15 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel10 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel11 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel12 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel13 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox16 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel14 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox17 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel15 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel16 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel17 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel18 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox18 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel19 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox19 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel20 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel21 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel22 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel23 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel24 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel25 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLabel26 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationCrossSectionBox01 As DataDynamics.ActiveReports.CrossSectionBox
+    Private WithEvents QuotationTextBox20 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationTextBox21 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLine01 As DataDynamics.ActiveReports.Line
+    Private WithEvents QuotationLabel27 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLine02 As DataDynamics.ActiveReports.Line
+    Private WithEvents QuotationCrossSectionLine01 As DataDynamics.ActiveReports.CrossSectionLine
+    Private WithEvents QuotationCrossSectionLine02 As DataDynamics.ActiveReports.CrossSectionLine
+    Private WithEvents QuotationCrossSectionLine03 As DataDynamics.ActiveReports.CrossSectionLine
+    Private WithEvents QuotationCrossSectionLine04 As DataDynamics.ActiveReports.CrossSectionLine
+    Private WithEvents QuotationLabel28 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationTextBox22 As DataDynamics.ActiveReports.TextBox
+    Private WithEvents QuotationLabel29 As DataDynamics.ActiveReports.Label
+    Private WithEvents QuotationLine03 As DataDynamics.ActiveReports.Line
+    Private WithEvents QuotationReportInfo01 As DataDynamics.ActiveReports.ReportInfo
+
+End Class

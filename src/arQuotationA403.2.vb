@@ -1,0 +1,6 @@
+Imports DataDynamics.ActiveReports
+
+Partial Public Class arQuotationA403
+    Inherits ActiveReport
+
+End Class

@@ -1,0 +1,7 @@
+Partial Public Class arReceiptA4
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    Private WithEvents DetailSection As DataDynamics.ActiveReports.Detail
+    Private WithEvents PageFooterSection As DataDynamics.ActiveReports.PageFooter
+
+End Class

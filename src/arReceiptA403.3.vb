@@ -1,0 +1,4 @@
+Partial Public Class arReceiptA403
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+End Class

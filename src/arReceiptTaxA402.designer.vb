@@ -1,0 +1,5 @@
+Partial Class arReceiptTaxA402
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    Private WithEvents PageFooter1 As DataDynamics.ActiveReports.PageFooter
+End Class

@@ -1,0 +1,10 @@
+Partial Public Class arReceiptTaxA405
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+#Region "Controles DesignerGenerated"
+    ''' <summary>
+    ''' WithEvents lets Handles clauses bind this footer's events; reassignment rewires them.
+    ''' </summary>
+    Private WithEvents PageFooter1 As DataDynamics.ActiveReports.PageFooter
+#End Region
+End Class

@@ -1,0 +1,6 @@
+Partial Public Class arReceiptTaxA409
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+    Private WithEvents PageFooter1 As DataDynamics.ActiveReports.PageFooter
+
+End Class

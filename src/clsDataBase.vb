@@ -1,0 +1,266 @@
+Imports DevExpress.XtraGrid
+Imports Support
+
+''' <summary>
+''' Every method works through the shared DatabaseModule connection, and each call replaces
+''' DatabaseModule.Command or Adapter, so one taken from there earlier is no longer current.
+''' </summary>
+Public Class clsDataBase
+    Public Function DataSetBound(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
+
+        Try
+            ' An already open connection is reused; it is opened only when closed.
+            If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+            DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(Sql, DatabaseModule.Connection)
+            DatabaseModule.DataSet = New DataSet
+            DatabaseModule.DataSet.Clear()
+            Dim i As Integer = DatabaseModule.Adapter.Fill(DatabaseModule.DataSet, strTable)
+            DGV.DataSource = DatabaseModule.DataSet.Tables(strTable)
+            DatabaseModule.Adapter.Dispose()
+            DatabaseModule.DataSet.Dispose()
+            DatabaseModule.Connection.Close()
+            ' The row count is returned to the caller; on any error the message is shown and 0 is
+            ' returned.
+            Return DatabaseModule.DataSet.Tables(0).Rows.Count
+        Catch ex As Exception
+            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            Return 0
+        End Try
+    End Function
+    Public Function DataReaderBound(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
+        Try
+            If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+            DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+            Dim dr As OleDb.OleDbDataReader = DatabaseModule.Command.ExecuteReader
+            Dim dt As New DataTable
+            ' Load reads the whole reader, so the grid binds to a filled table.
+            dt.Load(dr)
+            DGV.DataSource = dt
+            dt.Dispose()
+            DatabaseModule.Connection.Close()
+            Return dt.Rows.Count
+        Catch ex As Exception
+            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            Return 0
+        End Try
+    End Function
+    Public Function DoSQL(ByVal Sql As String) As Boolean
+        Dim result As Boolean = False
+        DatabaseModule.Command = New OleDb.OleDbCommand
+        ' Opening sits outside the Try, so a failure to open reaches the caller instead of the
+        ' message box.
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        Try
+            DatabaseModule.Command.Connection = DatabaseModule.Connection
+            DatabaseModule.Command.CommandType = CommandType.Text
+            DatabaseModule.Command.CommandText = Sql
+            ' The affected-row count is not used; True means only that no exception was raised.
+            Dim i As Integer = DatabaseModule.Command.ExecuteNonQuery
+            DatabaseModule.Command.Dispose()
+            result = True
+        Catch ex As Exception
+            Dim dlr As MsgBoxResult = MsgBox("Lỗi: " & ex.Message, MsgBoxStyle.DefaultButton1 + MsgBoxStyle.ApplicationModal + MsgBoxStyle.Critical, "Xác nhận")
+        End Try
+        Return result
+    End Function
+    Public Function SetupNewPK(ByVal Sql As String) As Long
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        ' ExecuteScalar runs here and again below, so Sql must return the same value both times. A
+        ' NULL result, as MAX gives on an empty table, starts numbering at 1; otherwise the value
+        ' plus one, e.g. 41 gives 42.
+        If IsDBNull(DatabaseModule.Command.ExecuteScalar) Then
+            Return 1
+        Else
+            Return CLng(DatabaseModule.Command.ExecuteScalar + 1)
+        End If
+    End Function
+    Public Function DuplicateName(ByVal Sql As String) As Boolean
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        ' A query returning no row gives Nothing, which converts to False; any nonzero value gives
+        ' True.
+        Return CBool(DatabaseModule.Command.ExecuteScalar)
+    End Function
+    Public Function CheckDuplicateID(ByVal Sql As String) As Integer
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        ' No row converts to 0.
+        Return CInt(DatabaseModule.Command.ExecuteScalar)
+    End Function
+    Public Function SetupAutoID(ByVal Sql As String) As Long
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        ' Same rule as SetupNewPK: NULL gives 1, otherwise the scalar plus one.
+        If IsDBNull(DatabaseModule.Command.ExecuteScalar) Then
+            Return 1
+        Else
+            Return CLng(DatabaseModule.Command.ExecuteScalar + 1)
+        End If
+    End Function
+    Public Function RecordCount(ByVal Sql As String) As Long
+        Try
+            If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+            DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(Sql, DatabaseModule.Connection)
+            DatabaseModule.DataSet = New DataSet
+            ' Every row is loaded just to be counted.
+            Dim i As Integer = DatabaseModule.Adapter.Fill(DatabaseModule.DataSet, "TBL")
+            DatabaseModule.Adapter.Dispose()
+            DatabaseModule.DataSet.Dispose()
+            DatabaseModule.Connection.Close()
+            Return DatabaseModule.DataSet.Tables("TBL").Rows.Count
+        Catch ex As Exception
+            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            Return 0
+        End Try
+    End Function
+    Public Function GetMaxPK(ByVal Sql As String) As Long
+        Try
+            If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+            DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+            ' A NULL result gives 0; errors also give 0 after the message, so callers cannot tell
+            ' them apart.
+            If IsDBNull(DatabaseModule.Command.ExecuteScalar) Then
+                Return 0
+            Else
+                Return CLng(DatabaseModule.Command.ExecuteScalar)
+            End If
+        Catch ex As Exception
+            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            Return 0
+        End Try
+    End Function
+    Public Function GetMaxID(ByVal Sql As String) As String
+        Try
+            If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+            DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+            ' NULL and errors both give an empty string.
+            If IsDBNull(DatabaseModule.Command.ExecuteScalar) Then
+                Return ""
+            Else
+                Return CStr(DatabaseModule.Command.ExecuteScalar)
+            End If
+        Catch ex As Exception
+            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            Return ""
+        End Try
+    End Function
+    Public Function GetPrimaryKey(ByVal Sql As String) As Long
+        Try
+            If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+            DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(Sql, DatabaseModule.Connection)
+            DatabaseModule.DataSet = New DataSet
+            Dim i As Integer = DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
+            DatabaseModule.Adapter.Dispose()
+            DatabaseModule.DataSet.Dispose()
+            DatabaseModule.Connection.Close()
+            ' A query returning no rows throws here; the catch shows the message and returns 0.
+            Return CLng(DatabaseModule.DataSet.Tables(0).Rows(0).Item(0))
+        Catch ex As Exception
+            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            Return 0
+        End Try
+    End Function
+    Public Function SetupFormatNew(ByVal Sql As String, ByVal sPrefix As String, ByVal sMinus As String, ByVal sYear As String, ByVal sLength As String, ByVal sMonth As String) As DataTable
+        Dim iCount As Long
+        Dim dt As New DataTable
+        Dim Col1 As DataColumn = dt.Columns.Add("dtI_IDNumber", GetType(String))
+        Dim Col2 As DataColumn = dt.Columns.Add("dtC_Prefix", GetType(Boolean))
+        Dim Col3 As DataColumn = dt.Columns.Add("dtC_Minus", GetType(Boolean))
+        Dim Col4 As DataColumn = dt.Columns.Add("dtC_Year", GetType(Integer))
+        Dim Col5 As DataColumn = dt.Columns.Add("dtC_Length", GetType(Boolean))
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        DatabaseModule.Command.Connection = DatabaseModule.Connection
+        DatabaseModule.Command.CommandText = Sql
+        DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
+        iCount = 1
+        If DatabaseModule.Reader.HasRows Then
+            While DatabaseModule.Reader.Read
+                ' Values are placed by position, not by name, so the argument order decides which
+                ' column each value lands in; Rows.Add converts each to that column's type.
+                dt.Rows.Add(DatabaseModule.Reader.Item(sPrefix), DatabaseModule.Reader.Item(sMinus), DatabaseModule.Reader.Item(sYear), DatabaseModule.Reader.Item(sLength), DatabaseModule.Reader.Item(sMonth))
+            End While
+            iCount = iCount + 1
+        End If
+        ' Only the reader is closed; the shared connection stays open for the next call.
+        DatabaseModule.Reader.Close()
+        SetupFormatNew = dt
+    End Function
+    Public Function SetupFormat(ByVal Sql As String, ByVal sPrefix As String, ByVal sMinus As String, ByVal sYear As String, ByVal sLength As String) As DataTable
+        Dim iCount As Long
+        Dim dt As New DataTable
+        Dim Col1 As DataColumn = dt.Columns.Add("dtI_IDNumber", GetType(String))
+        Dim Col2 As DataColumn = dt.Columns.Add("dtC_Prefix", GetType(Boolean))
+        Dim Col3 As DataColumn = dt.Columns.Add("dtC_Minus", GetType(Boolean))
+        Dim Col4 As DataColumn = dt.Columns.Add("dtC_Year", GetType(Integer))
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        DatabaseModule.Command.Connection = DatabaseModule.Connection
+        DatabaseModule.Command.CommandText = Sql
+        DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
+        iCount = 1
+        If DatabaseModule.Reader.HasRows Then
+            While DatabaseModule.Reader.Read
+                dt.Rows.Add(DatabaseModule.Reader.Item(sPrefix), DatabaseModule.Reader.Item(sMinus), DatabaseModule.Reader.Item(sYear), DatabaseModule.Reader.Item(sLength))
+            End While
+            iCount = iCount + 1
+        End If
+        DatabaseModule.Reader.Close()
+        SetupFormat = dt
+    End Function
+
+    Public Function PKControl(ByVal str As String, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing) As Integer
+        ' Single quotes are stripped before both lookup and insert, so a name typed with an
+        ' apostrophe is matched and stored without it.
+        str = str.Replace("'", "")
+        ' An empty name returns 0 without querying the database.
+        If str = "" Or str Is Nothing Or IsDBNull(str) Then Return 0
+        Dim ID As Integer
+        Dim NewID As Integer
+        ' Table and field names are joined into the SQL text; only the name value travels as a
+        ' parameter.
+        Dim sql As String = "Select * From " & strTable & " Where " & strFieldName & " = ?"
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        Dim cmdCheck As OleDb.OleDbCommand = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
+        cmdCheck.Parameters.Add("@Name", OleDb.OleDbType.VarChar).Value = str
+        ' ExecuteScalar yields the first column of the first row of "Select *", so that column is
+        ' taken as the key; when no row matches, CInt turns the empty result into 0, meaning "not
+        ' found".
+        ID = CInt(cmdCheck.ExecuteScalar)
+        cmdCheck.Parameters.Clear()
+        If ID = 0 Then
+            sql = "Select " & strFieldPK & " From " & strTable
+            If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+            cmdCheck = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
+            ' The new key is the scalar result plus one, e.g. 41 gives 42.
+            NewID = CInt(cmdCheck.ExecuteScalar + 1)
+            ' If the insert throws, the message is shown and NewID is still returned.
+            Try
+                Using con As New OleDb.OleDbCommand
+                    con.Connection = DatabaseModule.Connection
+                    con.CommandType = CommandType.Text
+                    ' OleDb binds "?" placeholders by position, not by the "@" names, so the name
+                    ' must be added before the key to match this column order.
+                    con.CommandText = "Insert Into " & strTable & " (" & strFieldName & ", " & strFieldPK & ") Values (?, ?)"
+                    con.Parameters.Add("@Name", OleDb.OleDbType.VarChar).Value = str
+                    con.Parameters.Add("@ID", OleDb.OleDbType.Integer).Value = NewID
+                    Dim i As Integer = con.ExecuteNonQuery
+                    con.Parameters.Clear()
+                End Using
+            Catch ex As Exception
+                Dim r As DialogResult = MessageBox.Show(ex.Message)
+            End Try
+        Else
+            NewID = ID
+        End If
+        cmdCheck.Dispose()
+        Return NewID
+    End Function
+    Public Function CheckAutoMonth(ByVal Sql As String) As Boolean
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        ' No row gives False; any nonzero value gives True.
+        Return CBool(DatabaseModule.Command.ExecuteScalar)
+    End Function
+End Class

@@ -1,0 +1,154 @@
+Imports DevExpress.XtraEditors
+Imports Support
+
+Partial Public Class frmBarcodeMain
+    Inherits XtraForm
+
+    Friend WithEvents BarcodeShapeCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents SettingsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DataGrid2 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents ElephantItem As DevComponents.DotNetBar.ButtonItem
+
+    Private Sub ValidateInput(sender As Object, e As EventArgs)
+        Dim isDone As Boolean = Holder043.Invoke(SearchBox)
+    End Sub
+
+    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
+        Dim keyCode As Keys = PurchaseLedger.Invoke(e)
+
+        ' Select Case takes the first matching Case, so a key listed under more than one stored
+        ' value follows the earliest one. A key matching the first Case does nothing; any key that
+        ' matches no Case is ignored.
+        Select Case CInt(keyCode)
+            Case Support.ConstantTable.ReadInt32(4644)
+            ' These keys leave before anything else runs.
+            Case Support.ConstantTable.ReadInt32(4648), Support.ConstantTable.ReadInt32(4652), Support.ConstantTable.ReadInt32(4656)
+                Exit Sub
+            Case Support.ConstantTable.ReadInt32(4660)
+                Call PrintBarcodes(sender, e)
+            Case Support.ConstantTable.ReadInt32(4664)
+                FormCloser.Invoke(Me)
+        End Select
+    End Sub
+
+    Private Sub InitializeForm(sender As Object, e As EventArgs)
+        FuelHolder.InvokeStatic(LocaleHolder.InvokeStatic(StringTable2.GetString(538), Support.ConstantTable.ReadSingle(4668), CType(Support.ConstantTable.ReadInt32(4672), FontStyle), CType(Support.ConstantTable.ReadInt32(4676), GraphicsUnit), CByte(Support.ConstantTable.ReadInt32(4680))))
+        Holder049.Invoke(Me, Support.ConstantTable.ReadInt32(4684) <> 0)
+        VesperHolder.Invoke(Me, Support.ConstantTable.ReadInt32(4688) <> 0)
+        DrinkHolder.Invoke(Me, Support.ConstantTable.ReadInt32(4692) <> 0)
+        DimensionHolder.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4696), FormBorderStyle))
+        TerminalLock.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4700), DockStyle))
+        FormNameSetter.Invoke(Me, StringTable2.GetString(6389))
+        DiscountRule.Invoke(CaptionLabel, YearEndHolder.InvokeStatic())
+
+        ' The option lists are filled first; the option states below are set only after that.
+        Call FillSelectionLists()
+        Call SetupResultsGrid()
+
+        SlotHolder052.Invoke(FirstOption, Support.ConstantTable.ReadInt32(4704) <> 0)
+        ' This must come before LoadRecords, because the state of SecondOption chooses which query
+        ' fills the suggestions.
+        SlotHolder052.Invoke(SecondOption, Support.ConstantTable.ReadInt32(4708) <> 0)
+        AppFlags.StateFlag = Support.ConstantTable.ReadInt32(4712) <> 0
+
+        ' Mode and source are set before the suggestion list is attached. The list is filled
+        ' completely before it is handed to SearchBox.
+        InstanceHolder059.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4716), AutoCompleteMode))
+        QuoteHolder2.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4720), AutoCompleteSource))
+
+        Dim suggestions As AutoCompleteStringCollection = SelfHolder126.InvokeStatic()
+        Call LoadRecords(suggestions)
+        InstanceHolder124.Invoke(SearchBox, suggestions)
+    End Sub
+
+    Private Sub FillSelectionLists()
+        ProtectedSelfHolder110.Invoke(OfferHolder2.Invoke(HeaderControl), Support.ConstantTable.ReadSingle(4724))
+        ProtectedSelfHolder022.Invoke(CaptionLabel, StringTable2.GetString(6474))
+        Holder029.Invoke(FirstOption, Support.ConstantTable.ReadInt32(4728) <> 0)
+
+        ' The start, end and step come from the table. If the step points away from the end, no
+        ' items are added. A zero step never ends.
+        For firstIndex As Integer = Support.ConstantTable.ReadInt32(4732) To Support.ConstantTable.ReadInt32(4740) Step Support.ConstantTable.ReadInt32(4736)
+            SlotHolder029.Invoke(InstanceHolder076.Invoke(FirstCombo), firstIndex)
+        Next
+        AppearanceHelper.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4744))
+
+        For secondIndex As Integer = Support.ConstantTable.ReadInt32(4748) To Support.ConstantTable.ReadInt32(4756) Step Support.ConstantTable.ReadInt32(4752)
+            SlotHolder029.Invoke(InstanceHolder076.Invoke(SecondCombo), secondIndex)
+        Next
+        AppearanceHelper.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4760))
+
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6523))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6550))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6569))
+        AppearanceHelper.Invoke(ThirdCombo, Support.ConstantTable.ReadInt32(4764))
+
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6584))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6609))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6632))
+        AppearanceHelper.Invoke(FourthCombo, Support.ConstantTable.ReadInt32(4768))
+
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeCombo), StringTable2.GetString(6655))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeCombo), StringTable2.GetString(6696))
+        AppearanceHelper.Invoke(BarcodeShapeCombo, Support.ConstantTable.ReadInt32(4772))
+
+        ' CByte throws OverflowException if the stored value is outside 0 to 255.
+        ConfigLevel = CByte(Support.ConstantTable.ReadInt32(4776))
+        Holder029.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4780) <> 0)
+        Holder029.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4784) <> 0)
+    End Sub
+
+    ''' <summary>
+    ''' This rebuilds the suggestions from scratch, so a change to SecondOption picks up the other
+    ''' query.
+    ''' </summary>
+    Private Sub ConfigureAutoComplete()
+        InstanceHolder059.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4788), AutoCompleteMode))
+        QuoteHolder2.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4792), AutoCompleteSource))
+
+        Dim suggestions As AutoCompleteStringCollection = SelfHolder126.InvokeStatic()
+        Call LoadRecords(suggestions)
+        InstanceHolder124.Invoke(SearchBox, suggestions)
+    End Sub
+
+    Private Sub LoadRecords(suggestions As AutoCompleteStringCollection)
+        Dim row As DataRow
+
+        ' A new DataSet is made on every call, so rows from an earlier load are never mixed in.
+        DatabaseModule.DataSet = SelfHolder017.InvokeStatic()
+        ' The connection is opened only when its state equals the stored value. In any other state
+        ' it is used as it is.
+        If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = Support.ConstantTable.ReadInt32(4796) Then Holder081.Invoke(DatabaseModule.Connection)
+
+        Try
+            If BoolConverter.Invoke(SecondOption) Then
+                DatabaseModule.Command = JuniperHolder.InvokeStatic(StringTable2.GetString(6739), DatabaseModule.Connection)
+            Else
+                DatabaseModule.Command = JuniperHolder.InvokeStatic(StringTable2.GetString(6866), DatabaseModule.Connection)
+            End If
+
+            DatabaseModule.Adapter = AdapterHolder.InvokeStatic(DatabaseModule.Command)
+            InstanceHolder002.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
+
+            ' The adapter, command and connection are passed on after the fill. The loop below
+            ' reads only the DataSet in memory.
+            SlotHolder062.Invoke(DatabaseModule.Adapter)
+            SlotHolder062.Invoke(DatabaseModule.Command)
+            ColorTheme.Invoke(DatabaseModule.Connection)
+
+            For Each row In CommentHolder.Invoke(WarehouseHolder.Invoke(ProtectedSelfHolder073.Invoke(DatabaseModule.DataSet), Support.ConstantTable.ReadInt32(4800)))
+                SlotHolder059.Invoke(suggestions, SelfHolder134.Invoke(SlotHolder122.Invoke(row, Support.ConstantTable.ReadInt32(4804))))
+            Next
+
+        Catch ex As Exception
+            ' On any failure a message is shown and the form keeps running. Suggestions added
+            ' before the failure stay in the list.
+            SelfHolder112.InvokeStatic(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(4812), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(4816), MessageBoxIcon))
+        End Try
+    End Sub
+
+    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs)
+        SlotHolder062.Invoke(Me)
+    End Sub
+
+End Class

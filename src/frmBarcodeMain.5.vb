@@ -1,0 +1,105 @@
+Imports Support
+
+Partial Class frmBarcodeMain
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub SetupResultsGrid()
+        ' Both calls act on DataGridViewX1 before any column is built, so they must stay ahead
+        ' of the column additions below.
+        PageLayout.Invoke(Holder41.Invoke(Me.DataGridViewX1))
+        NightjarHolder.Invoke(EquipmentHolder.Invoke(Me.DataGridViewX1))
+        Dim textColumn1 As DataGridViewTextBoxColumn = SlotHolder105.Create()
+        Dim textColumn2 As DataGridViewTextBoxColumn = SlotHolder105.Create()
+        Dim textColumn3 As DataGridViewTextBoxColumn = SlotHolder105.Create()
+        Dim doubleColumn As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn = Holder129.Create()
+        Dim integerColumn As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn = InstanceHolder137.Create()
+        Dim buttonColumn As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn = ToolbarState.Create()
+        Dim gridColumns As DataGridViewColumnCollection = EquipmentHolder.Invoke(Me.DataGridViewX1)
+        ' The column count and the six slot indices are read from consecutive stored values
+        ' four bytes apart, matching the size of an Int32: 4996 holds the count and 5000 to
+        ' 5020 hold the indices. The count must be at least six and the indices must all
+        ' differ, or a slot stays Nothing or the assignment is out of range.
+        Dim newColumns As DataGridViewColumn() = DataGridViewColumnArrayFactory.NewDataGridViewColumnArray(ResourceReader.ReadInt32(4996))
+        ' The slot each column takes comes from the stored indices, not from the order of
+        ' these lines.
+        newColumns(ResourceReader.ReadInt32(5000)) = textColumn1
+        newColumns(ResourceReader.ReadInt32(5004)) = textColumn2
+        newColumns(ResourceReader.ReadInt32(5008)) = textColumn3
+        newColumns(ResourceReader.ReadInt32(5012)) = doubleColumn
+        newColumns(ResourceReader.ReadInt32(5016)) = integerColumn
+        newColumns(ResourceReader.ReadInt32(5020)) = buttonColumn
+        Holder0332.Invoke(gridColumns, newColumns)
+
+        SlotHolder076.Invoke(textColumn1, StringTable2.GetString(8966))
+        TillCounts.Invoke(textColumn1, StringTable2.GetString(8966))
+        ' Any nonzero stored value becomes True. The same rule holds for every flag read with
+        ' "<> 0" below.
+        MilestoneHolder.Invoke(textColumn1, ResourceReader.ReadInt32(5024) <> 0)
+
+        SlotHolder076.Invoke(textColumn2, StringTable2.GetString(8985))
+        TillCounts.Invoke(textColumn2, StringTable2.GetString(9336))
+        OpeningBalance.Invoke(textColumn2, ResourceReader.ReadInt32(5028) <> 0)
+
+        SlotHolder076.Invoke(textColumn3, StringTable2.GetString(9004))
+        TillCounts.Invoke(textColumn3, StringTable2.GetString(9357))
+        OpeningBalance.Invoke(textColumn3, ResourceReader.ReadInt32(5032) <> 0)
+
+        SlotHolder076.Invoke(doubleColumn, StringTable2.GetString(9027))
+        TillCounts.Invoke(doubleColumn, StringTable2.GetString(9378))
+        ' CType does not check that the stored number is a defined
+        ' DataGridViewContentAlignment member. It is passed through as read, and the enum
+        ' casts below work the same way.
+        InstanceHolder044.Invoke(ProtectedSelfHolder066.Invoke(RefundQueue.Invoke(doubleColumn)), CType(ResourceReader.ReadInt32(5036), DataGridViewContentAlignment))
+        InstanceHolder044.Invoke(MarginSetting.Invoke(doubleColumn), CType(ResourceReader.ReadInt32(5040), DataGridViewContentAlignment))
+        AuditTrail.Invoke(MarginSetting.Invoke(doubleColumn), StringTable2.GetString(9403))
+        OpeningBalance.Invoke(doubleColumn, ResourceReader.ReadInt32(5044) <> 0)
+
+        SlotHolder076.Invoke(integerColumn, StringTable2.GetString(9046))
+        TillCounts.Invoke(integerColumn, StringTable2.GetString(9408))
+        ' This repeats the double column's alignment steps, but with its own stored values.
+        InstanceHolder044.Invoke(ProtectedSelfHolder066.Invoke(RefundQueue.Invoke(integerColumn)), CType(ResourceReader.ReadInt32(5048), DataGridViewContentAlignment))
+        InstanceHolder044.Invoke(MarginSetting.Invoke(integerColumn), CType(ResourceReader.ReadInt32(5052), DataGridViewContentAlignment))
+        OpeningBalance.Invoke(integerColumn, ResourceReader.ReadInt32(5056) <> 0)
+        Holder40.Invoke(integerColumn, ResourceReader.ReadInt32(5060))
+        LocaleSettings.Invoke(integerColumn, ResourceReader.ReadInt32(5064))
+        ExchangeRateHolder.Invoke(integerColumn, ResourceReader.ReadInt32(5068))
+
+        TillCounts.Invoke(buttonColumn, "")
+        Holder001.Invoke(buttonColumn, StringTable2.GetString(9435))
+        SlotHolder076.Invoke(buttonColumn, StringTable2.GetString(9452))
+        SlotHolder129.Invoke(buttonColumn, ResourceReader.ReadInt32(5072) <> 0)
+        Holder106.Invoke(buttonColumn, ResourceReader.ReadInt32(5076))
+        OpeningBalance.Invoke(buttonColumn, ResourceReader.ReadInt32(5080) <> 0)
+
+        Dim grid As DevComponents.DotNetBar.Controls.DataGridViewX = Me.DataGridViewX1
+        LedgerPosting.Invoke(grid, ResourceReader.ReadInt32(5084) <> 0)
+        Holder024.Invoke(grid, ResourceReader.ReadInt32(5088) <> 0)
+        ProtectedSelfHolder144.Invoke(grid, ResourceReader.ReadInt32(5092) <> 0)
+        CheckHandler.Invoke(grid, ResourceReader.ReadInt32(5096) <> 0)
+        YellowthroatHolder.Invoke(grid, ResourceReader.ReadInt32(5100) <> 0)
+        InstanceHolder019.Invoke(grid, CType(ResourceReader.ReadInt32(5104), DataGridViewSelectionMode))
+        Holder0342.Invoke(grid, ResourceReader.ReadInt32(5108) <> 0)
+        ' This reads the same string entry as the cell-style font at the end, so both fonts
+        ' change together if that entry changes.
+        InstanceHolder006.Invoke(grid, SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5112)))
+        IbexHolder.Invoke(grid, CType(ResourceReader.ReadInt32(5116), DataGridViewColumnHeadersHeightSizeMode))
+        SlotHolder061.Invoke(grid, ResourceReader.ReadInt32(5120) <> 0)
+        AgingHolder.Invoke(Holder0942.Invoke(grid), ResourceReader.ReadInt32(5124))
+        SlotHolder110.Invoke(Holder0942.Invoke(grid), ResourceReader.ReadInt32(5128))
+        ProtectedSelfHolder119.Invoke(grid, ResourceReader.ReadInt32(5132))
+        InstanceHolder123.Invoke(grid, ResourceReader.ReadInt32(5136) <> 0)
+        Holder1272.Invoke(SlotHolder011.Invoke(grid), Color.Empty)
+        SummaryPanel.Invoke(Holder26.Invoke(grid), SlotHolder127.Create())
+        Holder1272.Invoke(Holder117.Invoke(grid), InstanceHolder110.Create())
+        Holder31.Invoke(Holder117.Invoke(grid), GiftWrapOptions.Create())
+        Holder20.Invoke(grid, CType(ResourceReader.ReadInt32(5140), DataGridViewAutoSizeColumnsMode))
+        SlotHolder089.Invoke(grid)
+        SummaryPanel.Invoke(ShipmentHolder.Invoke(grid), SelfHolder082.Create())
+
+        Dim cellStyle As DataGridViewCellStyle = ShiftReports.Invoke(grid)
+        SummaryPanel.Invoke(cellStyle, SlotHolder108.Create())
+        ShippingRates.Invoke(cellStyle, GiftWrapOptions.Create())
+        OnyxHolder.Invoke(cellStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5144), CType(ResourceReader.ReadInt32(5148), FontStyle)))
+    End Sub
+
+End Class

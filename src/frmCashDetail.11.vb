@@ -1,0 +1,4 @@
+Partial Public Class frmCashDetail
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

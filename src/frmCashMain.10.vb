@@ -1,0 +1,132 @@
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
+Imports DevExpress.XtraGrid.Views.BandedGrid
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.Utils
+Imports System.Data.SqlClient
+Imports Support
+
+Partial Public Class frmCashMain
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Returns one row per sales order with BaysID 0 and an unpaid balance, meaning NetAmount is
+    ''' greater than PaidAmount.
+    ''' </summary>
+    Private Function GetSales_Orders(Optional ByVal PostMode As Byte = 0) As DataTable
+
+        'this function get all Available Cash Sales Orders 
+        DatabaseModule.SqlText = "select SALESORDER_OrderID as OrderID,SALESORDER_OrderNumber as OrderNumber,SALESORDER_CustomerName as CustomerName,EmployeeNAME as EmployeeName,SALESORDER_OrderDate as OrderDate,SALESORDER_DeliveryDate as DeliveryDate,SALESORDER_DueDate as DueDate,SALESORDER_PaidAmount as PaidAmount,SALESORDER_NetAmount as NetAmount from REAL_SalesOrders inner join REAL_View_Employees on SALESORDER_MadeByUserID=EmployeeID where SALESORDER_BaysID=0 and (SALESORDER_NetAmount-SALESORDER_PaidAmount)>0"
+        Dim recordCount As Long
+
+        Select Case PostMode
+            Case 0
+                ' These parameters are bound only when PostMode is 0, so this filter and the
+                ' binding below must change together. Any other mode returns open orders from
+                ' every store and date.
+                DatabaseModule.SqlText = DatabaseModule.SqlText & " and SALESORDER_StoreID=@StoreID" & " and SALESORDER_OrderDate>=@StartTime" & " and SALESORDER_OrderDate<=@EndTime"
+            Case 1
+        End Select
+
+        ' A new table is built on every call, replacing the one the previous load returned.
+        _cashTable = New DataTable
+        ' Sales Order Table Definition
+        Dim OrderID As DataColumn = _cashTable.Columns.Add("OrderID", GetType(Int32))
+        Dim OrderNumber As DataColumn = _cashTable.Columns.Add("OrderNumber", GetType(Int32))
+        Dim CustomerName As DataColumn = _cashTable.Columns.Add("CustomerName", GetType(String))
+        Dim EmployeeName As DataColumn = _cashTable.Columns.Add("EmployeeName", GetType(String))
+        Dim OrderDate As DataColumn = _cashTable.Columns.Add("OrderDate", GetType(DateTime))
+        Dim DeliveryDate As DataColumn = _cashTable.Columns.Add("DeliveryDate", GetType(DateTime))
+        Dim DueDate As DataColumn = _cashTable.Columns.Add("DueDate", GetType(DateTime))
+        Dim Priority As DataColumn = _cashTable.Columns.Add("Priority", GetType(String))
+        Dim NetAmount As DataColumn = _cashTable.Columns.Add("NetAmount", GetType(Double))
+
+        ' The shared connection is opened only when closed and is left open after reading.
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        If PostMode = 0 Then
+            DatabaseModule.Command.Parameters.AddWithValue("@StoreID", CStr(RecordStore.Defaults.StoreID))
+            DatabaseModule.Command.Parameters.AddWithValue("@StartTime", StringDateHelpers.FormatDateLong(DatabaseModule.StartTime))
+            DatabaseModule.Command.Parameters.AddWithValue("@EndTime", StringDateHelpers.FormatDateLong(DatabaseModule.EndTime))
+        End If
+        DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+
+        recordCount = 0
+        While DatabaseModule.Reader.Read()
+            If DatabaseModule.Reader.HasRows Then
+                ' Values must follow the column order defined above. Priority is computed from
+                ' PaidAmount rather than read directly.
+                _cashTable.Rows.Add(New Object() { _
+                    DatabaseModule.Reader("OrderID"), _
+                    DatabaseModule.Reader("OrderNumber"), _
+                    DatabaseModule.Reader("CustomerName"), _
+                    DatabaseModule.Reader("EmployeeName"), _
+                    DatabaseModule.Reader("OrderDate"), _
+                    DatabaseModule.Reader("DeliveryDate"), _
+                    DatabaseModule.Reader("DueDate"), _
+                    Me.GetPriority(CDbl(DatabaseModule.Reader("PaidAmount"))), _
+                    DatabaseModule.Reader("NetAmount")})
+            End If
+            ' Every row read is counted, so the label shows how many orders were loaded.
+            recordCount = recordCount + 1
+        End While
+
+        DatabaseModule.Reader.Close()
+        DatabaseModule.Command.Dispose()
+
+        txtSearch.Text = ""
+        txtSearch.Focus()
+        lblRecordCount.Text = "Total: " & CStr(recordCount) & " order(s)"
+        ' The count text changes width, so the period label is moved to stay 10 pixels to its
+        ' right.
+        lblPeriod.Left = lblRecordCount.Left + lblRecordCount.Width + 10
+        GridCashSOS.OptionsBehavior.Editable = False
+        btnPrint.Enabled = True
+
+        Return _cashTable
+
+    End Function
+
+    Private Sub GridCashSOS_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim hitInfo As GridHitInfo
+        Dim view As GridView
+        If TryCast(CTRLGridCashSales.MainView, GridView).RowCount = 0 Then
+        Else
+            '******************************** Get the cell that was selected **************************************************
+            view = TryCast(sender, GridView)
+            hitInfo = view.CalcHitInfo(TryCast(e, DXMouseEventArgs).Location)
+            ' A double-click on a column header is ignored.
+            If hitInfo.InColumn Then
+                Exit Sub
+            End If
+
+            Try
+                ' _lastRecordCount holds the focused row's OrderID, not a count.
+                _lastRecordCount = CLng(GridCashSOS.GetRowCellValue(GridCashSOS.FocusedRowHandle, GridCashSOS.Columns("OrderID")))
+                ' Zero or negative ids open nothing.
+                If IsNothing(_lastRecordCount) Or (_lastRecordCount > 0) = False Then
+                    Exit Sub
+                End If
+
+                DatabaseModule.IsExported = True
+                If TryCast(CTRLGridCashSales.MainView, GridView).RowCount = 0 Then
+                    Exit Sub
+                End If
+
+                ' The flags are reset only when ShowCashDetail returns normally. Any exception is
+                ' swallowed by the empty Catch.
+                DatabaseModule.IsDataLoaded = False
+                DatabaseModule.IsLocked = True
+
+                ShowCashDetail()
+
+                DatabaseModule.IsDataLoaded = True
+                DatabaseModule.IsLocked = False
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+
+End Class

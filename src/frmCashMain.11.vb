@@ -1,0 +1,98 @@
+Imports BelriRia.clsDataBase
+Imports System.Data.OleDb
+Imports System.Math
+Imports BelriRia.modGlobale
+Imports System
+Imports ActiveReports.Export.Pdf
+Imports ActiveReports.Export.Excel
+Imports System.Security.Cryptography
+Imports System.Text
+Imports Support
+
+Partial Public Class frmCashMain
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Removes the selected sales from the grid and reverses their linked database records, one by
+    ''' one. It may stop before any work (grid check, quiet mode or a declined confirmation for a
+    ''' large selection).
+    ''' </summary>
+    Private Sub ProcessCashPayment(sender As Object, e As EventArgs)
+        Dim recordId As Long
+        Dim SM As Long
+        Dim rowHandle As Integer
+        Dim sql As String
+        Dim cmd As OleDbCommand
+        Dim parts As String()
+        If PanelRegistry.Invoke(CashGridView) = ResourceReader.ReadInt32(16332) Then Exit Sub
+        If AppFlags.IsQuietMode Then
+            SelfHolder112.Apply(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(16336), MessageBoxButtons), CType(ResourceReader.ReadInt32(16340), MessageBoxIcon))
+            Exit Sub
+        End If
+        Dim liste As Integer() = ProtectedSelfHolder115.Invoke(CashGridView)
+        If CInt(Int32ArrayMeter.GetInt32Count(liste)) > ResourceReader.ReadInt32(16344) Then
+            Dim rep As Byte = CByte(SharedHolder117.Apply(StringTable2.GetString(34148), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(16348), MessageBoxButtons), CType(ResourceReader.ReadInt32(16352), MessageBoxIcon), CType(ResourceReader.ReadInt32(16356), MessageBoxDefaultButton)))
+            If rep = ResourceReader.ReadInt32(16360) Then Exit Sub
+        End If
+        ' SM counts the sales whose pre-check at 47 fails; after the loop it decides whether a
+        ' report is shown.
+        SM = ResourceReader.ReadInt32(16364)
+        ProtectedSelfHolder020.Invoke(CashGridView)
+
+        For idx As Integer = CInt(Int32ArrayMeter.GetInt32Count(liste)) - ResourceReader.ReadInt32(16368) To ResourceReader.ReadInt32(16428) Step ResourceReader.ReadInt32(16424)
+            ' This per-row check can leave the whole method mid-loop. Remaining rows stay
+            ' untouched, and neither the closing grid call nor the failure report runs.
+            If Holder23.Apply(SelfHolder134.Invoke(CriteriaBuilder.Invoke(CashGridView, ProtectedSelfHolder041.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
+            rowHandle = liste(idx)
+            If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) = ResourceReader.ReadInt32(16380) Then recordId = ExpiryMonitor.Apply(Holder067.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
+            sql = InstanceHolder095.Apply(StringTable2.GetString(34316), SlotHolder009.Apply(recordId), StringTable2.GetString(34710))
+            If ProtectedSelfHolder081.Invoke(_dataBase, sql) = ResourceReader.ReadInt32(16384) Then
+                DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(32243), SlotHolder009.Apply(recordId))
+                ' The shared connection is opened only conditionally; the command below depends on
+                ' it.
+                If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(16388) Then Holder081.Invoke(DatabaseModule.Connection)
+                cmd = PlanHolder.Apply()
+                Holder49.Invoke(cmd, DatabaseModule.Connection)
+                StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
+                ' The reader lives in the shared DatabaseModule.Reader and is closed at 64, before
+                ' the next statements run.
+                DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+                While InstanceHolder109.Invoke(DatabaseModule.Reader)
+                    parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(16392))
+                    parts(ResourceReader.ReadInt32(16396)) = StringTable2.GetString(32342)
+                    parts(ResourceReader.ReadInt32(16400)) = StaffRoster.Apply(DoubleConverter.Apply(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
+                    parts(ResourceReader.ReadInt32(16404)) = StringTable2.GetString(32439)
+                    parts(ResourceReader.ReadInt32(16408)) = SlotHolder009.Apply(Holder23.Apply(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
+                    parts(ResourceReader.ReadInt32(16412)) = ""
+                    ' Each reader row yields one statement, executed while the reader is still
+                    ' open.
+                    DatabaseModule.SqlText = SharedHolder031.Apply(parts)
+                    ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+                End While
+                ReaderCloser.Invoke(DatabaseModule.Reader)
+                sql = DayHolder.Apply(StringTable2.GetString(32478), SlotHolder009.Apply(recordId))
+                ' The second statement runs only when the first one reports success.
+                If ZincHolder.Invoke(_dataBase, sql) Then
+                    sql = DayHolder.Apply(StringTable2.GetString(24399), SlotHolder009.Apply(recordId))
+                    ZincHolder.Invoke(_dataBase, sql)
+                End If
+                ' The grid row goes only after its database statements have run, and the count
+                ' label is then rebuilt from the grid.
+                BarcodeLabels.Invoke(CashGridView, rowHandle)
+                ModuleHolder.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(PanelRegistry.Invoke(CashGridView)), StringTable2.GetString(29550)))
+                ' This reads CountLabel's measures, so it must follow the text update above.
+                AddressHolder.Invoke(CountSuffixLabel, CompanyHolder.Invoke(CountLabel) + InstanceHolder021.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
+            Else
+                SM = SM + ResourceReader.ReadInt32(16420)
+            End If
+        Next
+        SessionTimer.Invoke(CashGridView)
+        If SM > ResourceReader.ReadInt32(16432) Then
+            SelfHolder112.Apply(StringTable2.GetString(34773), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(16436), MessageBoxButtons), CType(ResourceReader.ReadInt32(16440), MessageBoxIcon))
+        End If
+    End Sub
+
+    Private Sub RefreshPaymentStatus(sender As Object, e As EventArgs)
+        Dim Sm As Boolean = Holder043.Invoke(PaidCheckBox)
+    End Sub
+End Class

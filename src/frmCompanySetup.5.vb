@@ -1,0 +1,13 @@
+Partial Public Class frmCompanySetup
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Takes FormClosed arguments, so both helpers receive this form after it closes.
+    ''' </summary>
+    Private Sub HandleCompanySetupClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        Support.SlotHolder062.Release(Me)
+        Support.XericHolder.Refresh(Me)
+    End Sub
+
+End Class

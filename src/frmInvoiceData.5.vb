@@ -1,0 +1,112 @@
+Imports BelriRia.ServiceGeneralTableForms
+Imports BelriRia.BusinessClasses
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.Data
+Imports Support
+
+Partial Public Class frmInvoiceData
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub InitializeData(ByVal sender As Object, ByVal e As EventArgs)
+        If AppFlags.IsQuietMode Then
+            ' The SQL text is kept on the shared DatabaseModule, so it stays set after this method
+            ' returns.
+            DatabaseModule.SqlText = StringTable2.GetString(31633)
+            ' In quiet mode a value read with the stored SQL text is compared with a limit; above
+            ' it a message is shown and the method returns before the load flags are set or the
+            ' detail view opens.
+            If ProtectedSelfHolder081.Invoke(_dataBase, DatabaseModule.SqlText) > ConstantTable.ReadInt32(56568) Then
+                SelfHolder112.Call(StringTable2.GetString(73233), StringTable2.GetString(9311), CType(ConstantTable.ReadInt32(56572), MessageBoxButtons), CType(ConstantTable.ReadInt32(56576), MessageBoxIcon))
+                Exit Sub
+            End If
+        End If
+        ' Both flags are set before OpenInvoiceDetail runs, so the detail view starts from these
+        ' values.
+        DatabaseModule.IsDataLoaded = ConstantTable.ReadInt32(56580) <> 0
+        DatabaseModule.IsUpdating = ConstantTable.ReadInt32(56584) <> 0
+        OpenInvoiceDetail()
+    End Sub
+
+    Private Sub SaveAndClose(ByVal sender As Object, ByVal e As EventArgs)
+        ' Columns are set up only after the new table is bound, the same order used wherever the
+        ' grid is reloaded.
+        GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56588) <> 0, ConstantTable.ReadInt32(56592)))
+        InitializeGridColumns()
+        Holder119.Invoke(Me)
+    End Sub
+
+    Private Sub ForwardEvent(ByVal sender As Object, ByVal e As EventArgs)
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdInvoices))) = ConstantTable.ReadInt32(56596) Then
+        Else
+            OnDetailButtonClick(ReportSourceResolver.Call(sender), e)
+        End If
+    End Sub
+
+    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        ' Or, unlike OrElse, evaluates both checks on every key press.
+        If SlotHolder106.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch)), "", ConstantTable.ReadInt32(56600) <> 0) = ConstantTable.ReadInt32(56604) Or EmptyStringCheck.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch))) = ConstantTable.ReadInt32(56608) Then
+        Else
+            If InstanceHolder023.Invoke(e) = ConstantTable.ReadInt32(56612) Then
+                LoginValidator.Invoke(e, ConstantTable.ReadInt32(56616) <> 0)
+                ' Each replacement reads the box's current text, so the three run in sequence on
+                ' each other's result; reordering them can change the outcome.
+                SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch)), StringTable2.GetString(232), "", ConstantTable.ReadInt32(56620), ConstantTable.ReadInt32(56624), CType(ConstantTable.ReadInt32(56628), CompareMethod)))
+                SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch)), StringTable2.GetString(10647), "", ConstantTable.ReadInt32(56632), ConstantTable.ReadInt32(56636), CType(ConstantTable.ReadInt32(56640), CompareMethod)))
+                SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch)), StringTable2.GetString(10650), "", ConstantTable.ReadInt32(56644), ConstantTable.ReadInt32(56648), CType(ConstantTable.ReadInt32(56652), CompareMethod)))
+                GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56656) <> 0, ConstantTable.ReadInt32(56660)))
+                InitializeGridColumns()
+                Holder119.Invoke(Me)
+            End If
+        End If
+    End Sub
+
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If PurchaseLedger.Invoke(e) = ConstantTable.ReadInt32(56664) Then
+            OnDetailButtonClick(ReportSourceResolver.Call(sender), e)
+            StockTracker2.Invoke(e, ConstantTable.ReadInt32(56668) <> 0)
+        End If
+    End Sub
+
+    Private Sub ConfigureGridView(ByVal sender As Object, ByVal e As EventArgs)
+        GridRefresher.Invoke(gvInvoices)
+        CostCenters.Invoke(QuantityRounder.Invoke(gvInvoices))
+        GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56672) <> 0, ConstantTable.ReadInt32(56676)))
+        InitializeGridColumns()
+        Holder119.Invoke(Me)
+        ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56680) <> 0)
+    End Sub
+
+    Private Sub BuildGroupSummaries(ByVal sender As Object, ByVal e As EventArgs)
+        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
+        Dim countSummary, totalSummary As GridGroupSummaryItem
+        If If(DatabaseModule.IsInitialized, 1, 0) = ConstantTable.ReadInt32(56684) Then
+        Else
+            GridBinder.Invoke(grdInvoices, BuildInvoiceTable(CByte(ConstantTable.ReadInt32(56688))))
+            Holder119.Invoke(Me)
+            ' This exit comes after binding, so the data is shown even when no summaries are
+            ' built.
+            If PanelRegistry.Invoke(gvInvoices) = ConstantTable.ReadInt32(56692) Then
+                Exit Sub
+            End If
+            GridRefresher.Invoke(gvInvoices)
+            CostCenters.Invoke(QuantityRounder.Invoke(gvInvoices))
+            ' The column looked up here by name is the one the count summary below is tied to.
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56696))
+            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56700) <> 0)
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gvInvoices), CType(ConstantTable.ReadInt32(56704), GroupFooterShowMode))
+            ' A count summary and a total summary are added to the view's group summaries, in that
+            ' order.
+            countSummary = Holder120.Call()
+            Holder084.Invoke(countSummary, StringTable2.GetString(17178))
+            SummaryTypeSetter.Invoke(countSummary, CType(ConstantTable.ReadInt32(56708), SummaryItemType))
+            Dim countIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvInvoices), countSummary)
+            totalSummary = Holder120.Call()
+            Holder084.Invoke(totalSummary, StringTable2.GetString(27584))
+            SummaryTypeSetter.Invoke(totalSummary, CType(ConstantTable.ReadInt32(56712), SummaryItemType))
+            ScheduleHolder.Invoke(totalSummary, StringTable2.GetString(31930))
+            QuarryHolder.Invoke(totalSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(27584)))
+            Dim totalIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvInvoices), totalSummary)
+        End If
+    End Sub
+End Class

@@ -1,0 +1,55 @@
+Imports Support
+
+Partial Public Class frmInvoiceDetail
+    Inherits Form
+
+    Private Sub ToggleOptionClicked(sender As Object, e As EventArgs)
+        ' Both branches set the same control; the checkbox only picks which stored flag applies.
+        If BoolConverter.Invoke(chkToggleOption) Then
+            Holder029.Invoke(ctlToggleTarget, ResourceReader.ReadInt32(73320) <> 0)
+        Else
+            Holder029.Invoke(ctlToggleTarget, ResourceReader.ReadInt32(73324) <> 0)
+        End If
+    End Sub
+
+    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
+        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(73328) Then
+            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(73332) <> 0)
+            SlotHolder130.Invoke(StringTable2.GetString(11733))
+        End If
+    End Sub
+
+    Private Sub HandleKeyPress(sender As Object, e As KeyPressEventArgs)
+        If InstanceHolder036.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(73336) Then
+            LoginValidator.Invoke(e, ResourceReader.ReadInt32(73340) <> 0)
+            SlotHolder130.Invoke(StringTable2.GetString(11733))
+        Else
+            ' Every other character gets its flag from IsWeekendDay on that same character.
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Invoke(InstanceHolder023.Invoke(e))))
+        End If
+    End Sub
+
+    Private Sub ApplyFilterClick(sender As Object, e As EventArgs)
+        SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(InstanceHolder115.Invoke(dtpFromDate), InstanceHolder115.Invoke(dtpToDate)))
+    End Sub
+
+    Private Sub ApplyConvertedFilterClick(sender As Object, e As EventArgs)
+        ' Fills the same label as ApplyFilterClick, but reads each date through ColumnWidthReader
+        ' and InstanceHolder070 first.
+        SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(InstanceHolder070.Invoke(ColumnWidthReader.Invoke(dtpFromDate)), InstanceHolder070.Invoke(ColumnWidthReader.Invoke(dtpToDate))))
+    End Sub
+
+    Private Sub ConfirmAndSaveClick(sender As Object, e As EventArgs)
+        ' When the selection matches the value read here, the handler returns before anything is
+        ' marked.
+        If KestrelHolder.GetLimit(cboSelection) = ResourceReader.ReadInt32(73344) Then
+            Exit Sub
+        ElseIf BoolConverter.Invoke(chkConfirm) Then
+            ' Both branches mark the same entry with the same text; the confirm box only picks the
+            ' flag.
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(cboSelection), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73348) <> 0)
+        Else
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(cboSelection), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73352) <> 0)
+        End If
+    End Sub
+End Class

@@ -1,0 +1,132 @@
+Imports System.Data.SqlClient
+Imports Support
+
+Partial Class frmInvoiceDetail
+    Inherits System.Windows.Forms.Form
+
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+        Me.Font = New System.Drawing.Font(Font.FontFamily.Name, CSng(16 * 1), Font.Style, Font.Unit, Font.GdiCharSet)
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = True
+        Me.FormBorderStyle = FormBorderStyle.FixedSingle
+
+        Call InitializeInvoiceGrid()
+        Call LoadInvoiceDetail3()
+
+        btnProduct.Visible = False
+        tmrFocus.Enabled = True
+        tmrSearch.Enabled = False
+
+        Call LoadPrintOptions()
+        Call LayoutPrimaryComboBox()
+        Call LayoutSecondaryComboBox()
+
+        Dim toolTip As ToolTip = New ToolTip()
+        toolTip.SetToolTip(btnSave, "")
+        toolTip.SetToolTip(btnPrint, "")
+        toolTip.SetToolTip(btnClose, "")
+
+        ' The flags pick the source grid: quotation export first, then cash filter, otherwise the
+        ' invoice list. Each flag is reset once read, so a later open falls back to the invoice
+        ' list.
+        If DatabaseModule.IsExported = False And DatabaseModule.IsFiltered = False Then
+            _isAdding = DatabaseModule.IsDataLoaded
+            If _isAdding Then
+                ' A new invoice reads no id, so _invoiceId keeps its previous value.
+                If AppFlags.IsNewInvoice = True Then
+                    btnNew.Enabled = False
+                    btnNew.Visible = False
+                    btnProduct.Visible = True
+                    btnEdit.Visible = False
+                    _cmbCustomer.BackColor = RecordStore.Defaults.DisabledBackColor
+                Else
+                    With My.Forms.frmInvoiceMain
+                        ' The id is column 0 of the focused row. An empty cell becomes "" through
+                        ' CStr, and CLng then throws InvalidCastException.
+                        _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                    End With
+                    Me.Refresh()
+                    btnNew.Enabled = True
+                    btnNew.Visible = True
+                End If
+            Else
+                With My.Forms.frmInvoiceMain
+                    _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                End With
+                Me.Refresh()
+                btnNew.Enabled = True
+                btnNew.Visible = True
+            End If
+        ElseIf DatabaseModule.IsExported Then
+            _isAdding = False
+            With My.Forms.frmQuotationToInvoice
+                _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+            End With
+            btnNew.Enabled = False
+            btnNew.Visible = False
+            Me.Activate()
+            DatabaseModule.IsExported = False
+            btnEdit.Visible = False
+            dtpInvoiceDate.EditValue = dtpInvoiceDate.DateTime
+            dtpInvoiceDueDate.EditValue = dtpInvoiceDueDate.Text
+        ElseIf DatabaseModule.IsFiltered Then
+            _isAdding = False
+            With My.Forms.frmCashToInvoice
+                _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+            End With
+            btnNew.Enabled = False
+            btnNew.Visible = False
+            Me.Refresh()
+            lblCountryCode.Text = ""
+            lblCustomerName.Text = ""
+            DatabaseModule.IsFiltered = False
+        End If
+
+        chkCash.Visible = True
+        ' This is cleared after all the control changes above, so the form opens unmodified.
+        AppFlags.IsModified = False
+
+        txtCashName.AutoCompleteMode = AutoCompleteMode.Suggest
+        txtCashName.AutoCompleteSource = AutoCompleteSource.CustomSource
+
+        Dim words As AutoCompleteStringCollection = New AutoCompleteStringCollection()
+        ' chkCash is read once here, so its state at load picks the query.
+        Call LoadAutoCompleteItems(words)
+        txtCashName.AutoCompleteCustomSource = words
+
+    End Sub
+    Private Sub LoadAutoCompleteItems(ByVal items As AutoCompleteStringCollection)
+
+        ' The shared DataSet is replaced on every call, dropping earlier results.
+        DatabaseModule.DataSet = New DataSet()
+
+        ' An already open connection is reused. It is closed only after a successful fill.
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+
+        Try
+
+            If chkCash.Checked = True Then
+                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+            Else
+                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+            End If
+
+            DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.Command)
+            DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
+            DatabaseModule.Adapter.Dispose()
+            DatabaseModule.Command.Dispose()
+            DatabaseModule.Connection.Close()
+
+            ' Names come from column 1 of the first table. A DBNull there throws, which is caught
+            ' below, and the names added so far are kept.
+            For Each row As DataRow In DatabaseModule.DataSet.Tables(0).Rows
+                items.Add(CType(row(1), String))
+            Next
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,64 @@
+Imports System.Data.SqlClient
+Imports Support
+
+Partial Public Class frmInvoiceMain
+    Inherits Form
+
+    Private Function BuildInvoiceTable(Optional ByVal isParent As Boolean = False, Optional ByVal parentID As Long = 0) As DataTable
+        DatabaseModule.SqlText = "select * from (select * from vInvoiceList union all " & _
+                                                "select * from vInvoiceListByBatch )vInvoiceList where 1=1"
+        Dim recordCount As Long
+
+        If isParent Then
+            If parentID = enumBatchType.GroupHead Then
+                DatabaseModule.SqlText = DatabaseModule.SqlText & "" & txtSearch.Text.Trim.Replace("'", "''") & "" & txtSearch.Text.Trim.Replace("'", "''") & "" & txtSearch.Text.Trim.Replace("'", "''") & "" & CStr(RecordStore.Defaults.BatchType) & "' "
+            Else
+                DatabaseModule.SqlText = DatabaseModule.SqlText & " and batchtype=" & CStr(RecordStore.Defaults.BatchType) & " and parentid='" & CStr(parentID) & "' "
+            End If
+        Else
+            DatabaseModule.SqlText = DatabaseModule.SqlText & " and batchtype=" & CStr(RecordStore.Defaults.BatchType) & "' "
+        End If
+
+        _invoiceTable = New DataTable()
+        Dim dcID As DataColumn = _invoiceTable.Columns.Add("", GetType(Integer))
+        Dim dcText1 As DataColumn = _invoiceTable.Columns.Add("", GetType(String))
+        Dim dcText2 As DataColumn = _invoiceTable.Columns.Add("", GetType(String))
+        Dim dcText3 As DataColumn = _invoiceTable.Columns.Add("", GetType(String))
+        Dim dcAmount1 As DataColumn = _invoiceTable.Columns.Add("", GetType(Double))
+        Dim dcAmount2 As DataColumn = _invoiceTable.Columns.Add("", GetType(Double))
+        Dim dcAmount3 As DataColumn = _invoiceTable.Columns.Add("", GetType(Double))
+        Dim dcDate As DataColumn = _invoiceTable.Columns.Add("", GetType(Date))
+
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        recordCount = 0
+        While DatabaseModule.Reader.Read()
+            If DatabaseModule.Reader.HasRows Then
+                Dim drNew As DataRow = _invoiceTable.Rows.Add(New Object() { _
+                    DatabaseModule.Reader(""), _
+                    DatabaseModule.Reader(""), _
+                    DatabaseModule.Reader(""), _
+                    DatabaseModule.Reader(""), _
+                    DatabaseModule.Reader(""), _
+                    DatabaseModule.Reader(""), _
+                    DatabaseModule.Reader(""), _
+                    DatabaseModule.Reader("")})
+            End If
+            recordCount += 1
+        End While
+        DatabaseModule.Reader.Close()
+        DatabaseModule.Command.Dispose()
+
+        txtSearch.Text = ""
+        Dim focused As Boolean = txtSearch.Focus()
+        lblRecordCount.Text = "" & CStr(recordCount) & ""
+        lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 5
+        tlInvoiceList.OptionsBehavior.Editable = False
+        btnEdit.Enabled = True
+        btnEdit.Enabled = True
+        btnDelete.Enabled = True
+
+        Return _invoiceTable
+    End Function
+End Class

@@ -1,0 +1,166 @@
+Imports DevComponents.DotNetBar
+Imports Support
+
+Partial Public Class frmMain
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub OpenManual(sender As System.Object, e As System.EventArgs)
+        ' Process.Start with a bare string goes through the shell and may return Nothing when no
+        ' new process is started.
+        Dim blah As Process = Process.Start(StringTable2.GetString(177776))
+    End Sub
+
+    Private Sub OpenSupportSite(sender As System.Object, e As System.EventArgs)
+        Dim blah As Process = Process.Start(StringTable2.GetString(177819))
+    End Sub
+
+    Private Sub LoadWindowSettings(sender As Object, e As System.EventArgs)
+        If BarcodeReader.Invoke(Me.barManager) Then
+            QuinceHolder.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82980) <> 0)
+            _isInitialized = ResourceReader.ReadInt32(82984) <> 0
+        Else
+            QuinceHolder.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82988) <> 0)
+            _isInitialized = ResourceReader.ReadInt32(82992) <> 0
+        End If
+        ' Stored under the same key string that SaveBooleanOption writes.
+        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148568), CStr(_isInitialized))
+    End Sub
+
+    Private Sub SaveBooleanOption(ByVal x As Boolean)
+        ' Both keys are set in memory before Save, so one write to the file holds both.
+        _iniConfig.GetSection(StringTable2.GetString(3452)).GetKey(StringTable2.GetString(148568)).Value = CStr(x)
+        Dim bResult As Boolean = _iniConfig.SetKeyValue(StringTable2.GetString(3452), StringTable2.GetString(3467), DatabaseModule.LabelText)
+        _iniConfig.Save(_configFilePath)
+    End Sub
+
+    Private Sub SaveStyleOption(ByVal x As Byte)
+        ' Uses the same key string that the style handlers pass to WriteSetting.
+        _iniConfig.GetSection(StringTable2.GetString(3452)).GetKey(StringTable2.GetString(148589)).Value = CStr(x)
+        Dim bResult As Boolean = _iniConfig.SetKeyValue(StringTable2.GetString(3452), StringTable2.GetString(3467), DatabaseModule.LabelText)
+        _iniConfig.Save(_configFilePath)
+    End Sub
+
+    Private Sub ApplyStyleVariant1(sender As Object, e As System.EventArgs)
+        ' CByte throws OverflowException if the stored value is outside 0 to 255. The index is set
+        ' before ApplyThemeSettings uses it and is written to settings only after the theme is
+        ' applied.
+        _themeIndex = CByte(ResourceReader.ReadInt32(82996))
+        ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83000), eStyle))
+        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+    End Sub
+
+    Private Sub ApplyStyleVariant2(sender As Object, e As System.EventArgs)
+        _themeIndex = CByte(ResourceReader.ReadInt32(83004))
+        ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83008), eStyle))
+        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+    End Sub
+
+    Private Sub ApplyStyleVariant3(sender As Object, e As System.EventArgs)
+        _themeIndex = CByte(ResourceReader.ReadInt32(83012))
+        ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83016), eStyle))
+        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+    End Sub
+
+    Private Sub ApplyStyleVariant4(sender As Object, e As System.EventArgs)
+        _themeIndex = CByte(ResourceReader.ReadInt32(83020))
+        ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83024), eStyle))
+        ' This variant and variant 5 also restyle the status bar, unlike the other five.
+        DocumentNumbering.Invoke(Me.statusBar, GiftWrapOptions.Invoke())
+        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+    End Sub
+
+    Private Sub ApplyStyleVariant5(sender As Object, e As System.EventArgs)
+        _themeIndex = CByte(ResourceReader.ReadInt32(83028))
+        ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83032), eStyle))
+        DocumentNumbering.Invoke(Me.statusBar, GiftWrapOptions.Invoke())
+        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+    End Sub
+
+    Private Sub ApplyStyleVariant6(sender As Object, e As System.EventArgs)
+        _themeIndex = CByte(ResourceReader.ReadInt32(83036))
+        ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83040), eStyle))
+        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+    End Sub
+
+    Private Sub ApplyStyleVariant7(sender As Object, e As System.EventArgs)
+        _themeIndex = CByte(ResourceReader.ReadInt32(83044))
+        ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83048), eStyle))
+        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+    End Sub
+
+    ''' <summary>
+    ''' The first colour goes to the ribbon and the second to the bar manager; every caller passes
+    ''' the same colour for both.
+    ''' </summary>
+    Private Sub ApplyThemeSettings(ByVal btChangeSkin As Byte, ByVal c1 As System.Drawing.Color, ByVal c2 As System.Drawing.Color, ByRef rStyle As eStyle)
+        Me.styleManager.ManagerStyle = rStyle
+        LocationHolder.Invoke(Me.ribbonControl, c1)
+        PurchaseHolder.Invoke(Me.barManager, c2)
+        Me.btnStyle1.Checked = ResourceReader.ReadInt32(83052) <> 0
+        Me.btnStyle2.Checked = ResourceReader.ReadInt32(83056) <> 0
+        Me.btnStyle3.Checked = ResourceReader.ReadInt32(83060) <> 0
+        Me.btnStyle4.Checked = ResourceReader.ReadInt32(83064) <> 0
+        Me.btnStyle5.Checked = ResourceReader.ReadInt32(83068) <> 0
+        Me.btnStyle6.Checked = ResourceReader.ReadInt32(83072) <> 0
+        Me.btnStyle7.Checked = ResourceReader.ReadInt32(83076) <> 0
+        ' All seven buttons are set first and this block runs after, so the one matching case
+        ' overrides its button; an index whose offset falls outside 0 to 6 matches no case and
+        ' leaves the seven as just set.
+        Select Case btChangeSkin - ResourceReader.ReadInt32(83080)
+            Case 0
+                Me.btnStyle1.Checked = ResourceReader.ReadInt32(83084) <> 0
+            Case 1
+                Me.btnStyle2.Checked = ResourceReader.ReadInt32(83088) <> 0
+            Case 2
+                Me.btnStyle3.Checked = ResourceReader.ReadInt32(83092) <> 0
+            Case 3
+                Me.btnStyle4.Checked = ResourceReader.ReadInt32(83096) <> 0
+            Case 4
+                Me.btnStyle5.Checked = ResourceReader.ReadInt32(83100) <> 0
+            Case 5
+                Me.btnStyle6.Checked = ResourceReader.ReadInt32(83104) <> 0
+            Case 6
+                Me.btnStyle7.Checked = ResourceReader.ReadInt32(83108) <> 0
+        End Select
+    End Sub
+
+    Private Sub CloseDialogHandler(sender As Object, e As System.EventArgs)
+        ' ShowDialog blocks until the dialog closes. A closed modal form is hidden, not disposed,
+        ' so this default instance is reused on the next call.
+        Dim result As DialogResult = My.Forms.frmConfirm.ShowDialog()
+    End Sub
+
+    Private Sub ConfirmDialogHandler(sender As Object, e As System.EventArgs)
+        Dim result As DialogResult = My.Forms.frmConfirm.ShowDialog()
+    End Sub
+
+    Private Sub ShowQuotationWindow(sender As Object, e As System.EventArgs)
+        Dim frmDetail As frmQuotationDetail
+        Dim frmQuotation, frmNewQuotation As frmQuotationMain
+        ' The detail window takes precedence: while it is open it is brought forward and the main
+        ' quotation window is not looked up.
+        Dim blnOpen As Boolean = Application.OpenForms.OfType(Of frmQuotationDetail)().Any()
+        If blnOpen Then
+            frmDetail = My.Forms.frmQuotationDetail
+            Dim blnFocused As Boolean = frmDetail.Focus()
+            frmDetail.Dock = CType(ResourceReader.ReadInt32(83112), DockStyle)
+            frmDetail = QuotationDetailFormHolder067.QuotationDetailForm
+        Else
+            blnOpen = Application.OpenForms.OfType(Of frmQuotationMain)().Any()
+            If blnOpen Then
+                frmQuotation = My.Forms.frmQuotationMain
+                Dim blnFocused As Boolean = frmQuotation.Focus()
+                frmQuotation.Dock = CType(ResourceReader.ReadInt32(83116), DockStyle)
+                frmQuotation = QuotationMainFormHolder047.QuotationMainForm
+            Else
+                ' Only here is a window shown. The My.Forms default instance is created on first
+                ' access, so it needs its MDI parent and dock set before Show.
+                frmNewQuotation = My.Forms.frmQuotationMain
+                frmNewQuotation.MdiParent = Me
+                frmNewQuotation.Dock = CType(ResourceReader.ReadInt32(83120), DockStyle)
+                frmNewQuotation.Show()
+                frmNewQuotation = QuotationMainFormHolder047.QuotationMainForm
+            End If
+        End If
+    End Sub
+End Class

@@ -1,0 +1,48 @@
+Imports Support
+
+Partial Public Class frmQuotationDetail
+    Inherits Form
+
+    Private Sub ValidateCode(ByVal code As String)
+        If SlotHolder106.Run(code, StringTable2.GetString(9452), ResourceReader.ReadInt32(100812) <> 0) = ResourceReader.ReadInt32(100816) Then
+            LedgerEntryHolder.Invoke(Holder41.Invoke(ctrlCodeDetail), InstanceHolder067.Invoke(ctrlCodeDetail))
+            ' Totals are recalculated only after the code detail is applied, so they include it.
+            CalculateTotals()
+        End If
+        Dim b As Boolean = Holder043.Invoke(pnlCodeLookup)
+    End Sub
+
+    Private Sub RefreshControlStates(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim h As Integer
+        If Not BoolConverter.Invoke(chkSelection) OrElse Not LotTracking.Invoke(chkSelection) Then
+            h = ResourceReader.ReadInt32(100820)
+        Else
+            h = ResourceReader.ReadInt32(100824)
+        End If
+        If h <> 0 Then
+            LoadQuotationDetail()
+            DepositHolder.Invoke(txtSelection, ResourceReader.ReadInt32(100828) <> 0)
+        Else
+            ' The text is emptied before the field's state changes, so no old value stays behind.
+            SlotHolder075.Invoke(txtSelection, "")
+            DepositHolder.Invoke(txtSelection, ResourceReader.ReadInt32(100832) <> 0)
+        End If
+        Dim b As Boolean = Holder043.Invoke(txtSelection)
+    End Sub
+
+    Private Sub SelectCustomer(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The customer dialog passes the chosen entry back through this shared field, so it is
+        ' cleared first to keep a stale value from being loaded when nothing is chosen.
+        DatabaseModule.UserName = ""
+        AppFlags.IsAddRequest = ResourceReader.ReadInt32(100836) <> 0
+        Dim m_frmCustomer As frmCustomer = SharedHolder132.Run()
+        Dim result As DialogResult = MeterHolder.Invoke(m_frmCustomer)
+        If (EmptyStringCheck.Run(DatabaseModule.UserName) > ResourceReader.ReadInt32(100840)) Or (If(SlotHolder106.Run(SelfHolder042.Run(DatabaseModule.UserName), "", ResourceReader.ReadInt32(100844) <> 0) = ResourceReader.ReadInt32(100848), 1, 0) = ResourceReader.ReadInt32(100852)) Then
+            PopulateQuotationDetail(DatabaseModule.UserName)
+        End If
+        ' Cleared again so the choice does not carry over to later readers of the shared field.
+        DatabaseModule.UserName = ""
+
+        Dim b As Boolean = Holder043.Invoke(m_frmAutoComplete)
+    End Sub
+End Class

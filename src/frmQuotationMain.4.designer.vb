@@ -1,0 +1,4 @@
+Partial Class frmQuotationMain
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,67 @@
+Imports System.Data.OleDb
+Imports BelriRia.clsMain
+Imports System.Data.SqlClient
+Imports DevExpress.XtraPrinting
+Imports DevExpress.XtraEditors
+
+Partial Public Class frmReceivedMain
+    Inherits Form
+
+#Region "GridAndXtra Editors Events"
+    Private Sub ReceivedKeyPress(sender As Object, e As KeyPressEventArgs)
+        Try
+            ' Reads the focused row first. If no row is focused, the lookup fails and the Catch
+            ' below shows the error message.
+            Dim ReceivedID As Integer = dgvReceived.GetDataRow(dgvReceived.FocusedRowHandle).Item("ReceivedID").ToString
+            ' In the ReceivedNo column, keys other than Enter, space and tab do nothing here, and
+            ' neither do the Up and Down codes.
+            If (dgvReceived.FocusedColumn.FieldName = "ReceivedNo" AndAlso e.KeyChar <> ControlChars.Cr AndAlso e.KeyChar <> " "c AndAlso e.KeyChar <> vbTab) OrElse e.KeyChar = Chr(Keys.Down) OrElse e.KeyChar = Chr(Keys.Up) Then
+            Else
+                If e.KeyChar = Chr(Keys.F5) Then
+                    ' The third argument is always True inside this branch.
+                    enable_disable_grid_columns(dgvReceived, Not (dgvReceived.Columns("CostPrice").OptionsColumn.ShowInCustomizationForm), e.KeyChar = Chr(Keys.F5))
+
+                    openXtraform(frmReceived.Text, New MainReceived.frmReceived, 1, dgvReceived.GetDataRow(dgvReceived.FocusedRowHandle).Item("ReceivedNo").ToString)
+                    dgvReceived_click()
+                    isRecordFoundReceived(Me)
+                ElseIf e.KeyChar = Chr(Keys.Enter) Then
+                    enable_disable_grid_columns(dgvReceived, Not (dgvReceived.Columns("CostPrice").OptionsColumn.ShowInCustomizationForm), e.KeyChar = Chr(Keys.Enter))
+
+                    openXtraform(frmReceived.Text, New MainReceived.frmReceived, 3, dgvReceived.GetDataRow(dgvReceived.FocusedRowHandle).Item("ReceivedNo").ToString)
+                    dgvReceived_click()
+                    isRecordFoundReceived(Me)
+                End If
+            End If
+        Catch ex As Exception
+            Dim Result As DialogResult = XtraMessageBox.Show(_UnExpectedError & " " & ex.Message, _Key, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Closes any wait dialog left open by the step that failed.
+            DevExpress.Utils.WaitDialogForm.CloseForm()
+        End Try
+    End Sub
+
+    Private Sub HandleKeyDown3(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then
+            dgvReceived_click()
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub SaveAndClose(sender As Object, e As EventArgs)
+        isEditMode = 2
+        setTranControls(True, True)
+        dgvReceived_click()
+        isRecordFoundReceived(Me)
+    End Sub
+
+    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs)
+        ' This handler has no Try, so a missing focused row raises to the caller.
+        Dim ReceivedID As Integer = dgvReceived.GetDataRow(dgvReceived.FocusedRowHandle).Item("ReceivedID").ToString
+        isEditMode = 1
+        ' Fields are cleared before controls are switched and the details are reloaded.
+        setBlankControl(Me)
+        setTranControls(False, True)
+        dgvReceived_click()
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,40 @@
+Partial Public Class frmSearchData
+    Inherits DevExpress.XtraEditors.XtraForm
+
+#Region "Constructor"
+
+#End Region
+
+#Region "Declarations"
+
+#End Region
+
+#Region "Methods"
+
+    Private Sub ApplyStoredOption(ByVal sender As Object, ByVal e As EventArgs)
+        LoadSearchResults()
+    End Sub
+
+#End Region
+
+
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub HandleRecordCountCheck(sender As Object, e As EventArgs)
+        If (grdView.RowCount > 0) = True Then
+
+        End If
+    End Sub
+
+    Private Sub HandleSearchKeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter Then
+            ' Enter acts like clicking the current cell, so the grid must have a current cell
+            ' here.
+            HandleGridCellClick(grdView, New DataGridViewCellEventArgs(grdView.CurrentCell.ColumnIndex, grdView.CurrentCell.RowIndex))
+            ' Suppressing the key stops the control from also handling Enter.
+            e.SuppressKeyPress = True
+        End If
+    End Sub
+End Class

@@ -1,0 +1,209 @@
+Imports System.Data.OleDb
+Imports Support
+
+Partial Public Class frmStartControl
+    Inherits Form
+
+    Private Sub ExportDailySales()
+        ' SqlText and Command live in DatabaseModule and are shared by all three totals, so each
+        ' method sets them again before use. If two of these methods overlapped, one could replace
+        ' the other's query.
+        DatabaseModule.SqlText = StringTable2.GetString(263901)
+        Dim reader As OleDbDataReader
+        Dim total As Double
+        Dim isMatch As Boolean
+        Try
+            DatabaseModule.Command = PlanHolder.Run()
+            ' Holder081 runs on the shared connection only when YewHolder's result for it equals
+            ' the stored value.
+            isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134304)
+            If isMatch Then
+                Holder081.Invoke(DatabaseModule.Connection)
+            End If
+            Holder49.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
+            StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
+            reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            ' The sum starts from a stored value rather than from the first row, so a query with
+            ' no rows shows that starting value. Each row adds the same column as a Double; rows
+            ' of 12.5 and 7.5 add 20 to it.
+            total = ResourceReader.ReadDouble(134308)
+            Do While InstanceHolder109.Invoke(reader)
+                total += DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(reader, StringTable2.GetString(264369))))
+            Loop
+            ' The reader is closed before SlotHolder062 acts on the command that produced it.
+            ReaderCloser.Invoke(reader)
+            SlotHolder062.Invoke(DatabaseModule.Command)
+            ' The label is only replaced after every row has been read, so a failure part-way
+            ' leaves the previous figure showing.
+            ModuleHolder.Invoke(lblDailySales, InstanceHolder095.Run(StringTable2.GetString(264396), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+        Catch ex As Exception
+            ' Only an exception whose text check scores above the stored limit leads to the
+            ' message and the helper start. Every other exception is dropped here, and the label
+            ' keeps whatever it showed before.
+            isMatch = SlotHolder010.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134316), CompareMethod)) > ResourceReader.ReadInt32(134320)
+            If isMatch Then
+                Dim result As DialogResult = SelfHolder112.Run(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134324), MessageBoxButtons), CType(ResourceReader.ReadInt32(134328), MessageBoxIcon))
+                Dim startedProcess As Process = InstanceHolder146.Run(StringTable2.GetString(264757))
+                ' The closing flag is set before SlotHolder081 runs, so that call already sees the
+                ' new value.
+                AppFlags.IsClosing = ResourceReader.ReadInt32(134332) <> 0
+                SlotHolder081.Run()
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the daily total. Only the query, the label, its leading text and the stored
+    ''' values differ.
+    ''' </summary>
+    Private Sub ExportWeeklySales()
+        DatabaseModule.SqlText = StringTable2.GetString(264882)
+        Dim reader As OleDbDataReader
+        Dim total As Double
+        Dim isMatch As Boolean
+        Try
+            DatabaseModule.Command = PlanHolder.Run()
+            isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134336)
+            If isMatch Then
+                Holder081.Invoke(DatabaseModule.Connection)
+            End If
+            Holder49.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
+            StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
+            reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            total = ResourceReader.ReadDouble(134340)
+            Do While InstanceHolder109.Invoke(reader)
+                total += DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(reader, StringTable2.GetString(264369))))
+            Loop
+            ReaderCloser.Invoke(reader)
+            SlotHolder062.Invoke(DatabaseModule.Command)
+            ModuleHolder.Invoke(lblWeeklySales, InstanceHolder095.Run(StringTable2.GetString(265352), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+        Catch ex As Exception
+            isMatch = SlotHolder010.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134348), CompareMethod)) > ResourceReader.ReadInt32(134352)
+            If isMatch Then
+                Dim result As DialogResult = SelfHolder112.Run(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
+                Dim startedProcess As Process = InstanceHolder146.Run(StringTable2.GetString(264757))
+                AppFlags.IsClosing = ResourceReader.ReadInt32(134364) <> 0
+                SlotHolder081.Run()
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as the daily total. Only the query, the label, its leading text and the stored
+    ''' values differ.
+    ''' </summary>
+    Private Sub ExportMonthlySales()
+        DatabaseModule.SqlText = StringTable2.GetString(265435)
+        Dim reader As OleDbDataReader
+        Dim total As Double
+        Dim isMatch As Boolean
+        Try
+            DatabaseModule.Command = PlanHolder.Run()
+            isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134368)
+            If isMatch Then
+                Holder081.Invoke(DatabaseModule.Connection)
+            End If
+            Holder49.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
+            StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
+            reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            total = ResourceReader.ReadDouble(134372)
+            Do While InstanceHolder109.Invoke(reader)
+                total += DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(reader, StringTable2.GetString(264369))))
+            Loop
+            ReaderCloser.Invoke(reader)
+            SlotHolder062.Invoke(DatabaseModule.Command)
+            ModuleHolder.Invoke(lblMonthlySales, InstanceHolder095.Run(StringTable2.GetString(265929), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+        Catch ex As Exception
+            isMatch = SlotHolder010.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134380), CompareMethod)) > ResourceReader.ReadInt32(134384)
+            If isMatch Then
+                Dim result As DialogResult = SelfHolder112.Run(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
+                Dim startedProcess As Process = InstanceHolder146.Run(StringTable2.GetString(264757))
+                AppFlags.IsClosing = ResourceReader.ReadInt32(134396) <> 0
+                SlotHolder081.Run()
+            End If
+        End Try
+    End Sub
+
+    Private Sub ShowCustomerForm(sender As Object, e As EventArgs)
+        AppFlags.IsNavigating = ResourceReader.ReadInt32(134400) <> 0
+        ' An already open customer screen is reused and only docked again. AboutBox and
+        ' HotelHolder run only for a new instance.
+        If ReminderQueue.Run().OfType(Of frmCustomer)().Any() Then
+            Dim customerForm As frmCustomer = ReportContext.ActiveDocument.frmCustomer
+            Dim focused As Boolean = Holder043.Invoke(customerForm)
+            TerminalLock.Invoke(customerForm, CType(ResourceReader.ReadInt32(134404), DockStyle))
+            customerForm = CustomerFormHolder.Value
+        Else
+            Dim newCustomerForm As frmCustomer = ReportContext.ActiveDocument.frmCustomer
+            AboutBox.Invoke(newCustomerForm, ReportContext.ActiveDocument.frmMain)
+            TerminalLock.Invoke(newCustomerForm, CType(ResourceReader.ReadInt32(134408), DockStyle))
+            HotelHolder.Invoke(newCustomerForm)
+            newCustomerForm = CustomerFormHolder.Value
+        End If
+    End Sub
+
+    Private Sub ShowEmployeeForm(sender As Object, e As EventArgs)
+        AppFlags.IsNavigating = ResourceReader.ReadInt32(134412) <> 0
+        ' Same reuse-or-create steps as the customer screen, for the employee screen.
+        If ReminderQueue.Run().OfType(Of frmEmployee)().Any() Then
+            Dim employeeForm As frmEmployee = ReportContext.ActiveDocument.frmEmployee
+            Dim focused As Boolean = Holder043.Invoke(employeeForm)
+            TerminalLock.Invoke(employeeForm, CType(ResourceReader.ReadInt32(134416), DockStyle))
+            employeeForm = EmployeeFormHolder.Value
+        Else
+            Dim newEmployeeForm As frmEmployee = ReportContext.ActiveDocument.frmEmployee
+            AboutBox.Invoke(newEmployeeForm, ReportContext.ActiveDocument.frmMain)
+            TerminalLock.Invoke(newEmployeeForm, CType(ResourceReader.ReadInt32(134420), DockStyle))
+            HotelHolder.Invoke(newEmployeeForm)
+            newEmployeeForm = EmployeeFormHolder.Value
+        End If
+    End Sub
+
+    Private Sub ShowProductForm(sender As Object, e As EventArgs)
+        AppFlags.IsNavigating = ResourceReader.ReadInt32(134424) <> 0
+        ' Same reuse-or-create steps as the customer screen, for the product screen.
+        If ReminderQueue.Run().OfType(Of frmProduct)().Any() Then
+            Dim productForm As frmProduct = ReportContext.ActiveDocument.frmProduct
+            Dim focused As Boolean = Holder043.Invoke(productForm)
+            TerminalLock.Invoke(productForm, CType(ResourceReader.ReadInt32(134428), DockStyle))
+            productForm = ProductFormHolder.ProductForm
+        Else
+            Dim newProductForm As frmProduct = ReportContext.ActiveDocument.frmProduct
+            AboutBox.Invoke(newProductForm, ReportContext.ActiveDocument.frmMain)
+            TerminalLock.Invoke(newProductForm, CType(ResourceReader.ReadInt32(134432), DockStyle))
+            HotelHolder.Invoke(newProductForm)
+            newProductForm = ProductFormHolder.ProductForm
+        End If
+    End Sub
+
+    Private Sub ShowInvoiceForm(sender As Object, e As EventArgs)
+        Dim invoiceDetail As frmInvoiceDetail
+        Dim invoiceMain, newInvoiceMain As frmInvoiceMain
+        ' The detail screen is checked before the main invoice screen, so an open detail screen
+        ' wins over the main one. A new detail screen is never created from here.
+        Dim isOpen As Boolean = ReminderQueue.Run().OfType(Of frmInvoiceDetail)().Any()
+        If isOpen Then
+            invoiceDetail = ReportContext.ActiveDocument.frmInvoiceDetail
+            Dim detailFocused As Boolean = Holder043.Invoke(invoiceDetail)
+            TerminalLock.Invoke(invoiceDetail, CType(ResourceReader.ReadInt32(134436), DockStyle))
+            invoiceDetail = InvoiceDetailFormHolder.Form
+        Else
+            ' Only when neither invoice screen is open is a new main screen created, given frmMain
+            ' through AboutBox and docked.
+            isOpen = ReminderQueue.Run().OfType(Of frmInvoiceMain)().Any()
+            If isOpen Then
+                invoiceMain = ReportContext.ActiveDocument.frmInvoiceMain
+                Dim mainFocused As Boolean = Holder043.Invoke(invoiceMain)
+                TerminalLock.Invoke(invoiceMain, CType(ResourceReader.ReadInt32(134440), DockStyle))
+                invoiceMain = InvoiceMainFormHolder.Value
+            Else
+                newInvoiceMain = ReportContext.ActiveDocument.frmInvoiceMain
+                AboutBox.Invoke(newInvoiceMain, ReportContext.ActiveDocument.frmMain)
+                TerminalLock.Invoke(newInvoiceMain, CType(ResourceReader.ReadInt32(134444), DockStyle))
+                HotelHolder.Invoke(newInvoiceMain)
+                newInvoiceMain = InvoiceMainFormHolder.Value
+            End If
+        End If
+    End Sub
+
+End Class

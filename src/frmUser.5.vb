@@ -1,0 +1,124 @@
+Imports Support
+
+Partial Public Class frmUser
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub SaveUserRecord()
+        Dim newId As Integer
+        Dim sqlParts() As String
+        If _isEditing Then
+            newId = CInt(Holder077.Invoke(_dataBase, StringTable2.GetString(279671)))
+            sqlParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(143824))
+            sqlParts(ResourceReader.ReadInt32(143828)) = StringTable2.GetString(279768)
+            sqlParts(ResourceReader.ReadInt32(143832)) = SelfHolder007.Run(newId)
+            sqlParts(ResourceReader.ReadInt32(143836)) = StringTable2.GetString(22544)
+            sqlParts(ResourceReader.ReadInt32(143840)) = Holder045.Invoke(txtUserName)
+            sqlParts(ResourceReader.ReadInt32(143844)) = StringTable2.GetString(22544)
+            sqlParts(ResourceReader.ReadInt32(143848)) = Holder045.Invoke(txtPassword)
+            sqlParts(ResourceReader.ReadInt32(143852)) = StringTable2.GetString(22544)
+            sqlParts(ResourceReader.ReadInt32(143856)) = Holder045.Invoke(txtFullName)
+            sqlParts(ResourceReader.ReadInt32(143860)) = StringTable2.GetString(22544)
+            sqlParts(ResourceReader.ReadInt32(143864)) = InstanceHolder048.Run(GetCheckedByte(chkActive))
+            sqlParts(ResourceReader.ReadInt32(143868)) = StringTable2.GetString(22544)
+            sqlParts(ResourceReader.ReadInt32(143872)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143876), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143880)) = StringTable2.GetString(22544)
+            sqlParts(ResourceReader.ReadInt32(143884)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143888), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143892)) = StringTable2.GetString(22544)
+            sqlParts(ResourceReader.ReadInt32(143896)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
+            sqlParts(ResourceReader.ReadInt32(143900)) = StringTable2.GetString(22676)
+            sqlParts(ResourceReader.ReadInt32(143904)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
+            sqlParts(ResourceReader.ReadInt32(143908)) = StringTable2.GetString(21394)
+            DatabaseModule.SqlText = SharedHolder031.Run(sqlParts)
+        Else
+            sqlParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(143912))
+            sqlParts(ResourceReader.ReadInt32(143916)) = StringTable2.GetString(280028)
+            sqlParts(ResourceReader.ReadInt32(143920)) = Holder045.Invoke(txtUserName)
+            sqlParts(ResourceReader.ReadInt32(143924)) = StringTable2.GetString(280089)
+            sqlParts(ResourceReader.ReadInt32(143928)) = Holder045.Invoke(txtPassword)
+            sqlParts(ResourceReader.ReadInt32(143932)) = StringTable2.GetString(280122)
+            sqlParts(ResourceReader.ReadInt32(143936)) = Holder045.Invoke(txtFullName)
+            sqlParts(ResourceReader.ReadInt32(143940)) = StringTable2.GetString(280163)
+            sqlParts(ResourceReader.ReadInt32(143944)) = InstanceHolder048.Run(GetCheckedByte(chkActive))
+            sqlParts(ResourceReader.ReadInt32(143948)) = StringTable2.GetString(61327)
+            sqlParts(ResourceReader.ReadInt32(143952)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143956), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143960)) = StringTable2.GetString(61368)
+            sqlParts(ResourceReader.ReadInt32(143964)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
+            sqlParts(ResourceReader.ReadInt32(143968)) = StringTable2.GetString(280190)
+            sqlParts(ResourceReader.ReadInt32(143972)) = SelfHolder007.Run(_currentRecordIndex)
+            sqlParts(ResourceReader.ReadInt32(143976)) = ""
+            DatabaseModule.SqlText = SharedHolder031.Run(sqlParts)
+        End If
+        If ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText) Then
+            Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SavedMessage)
+            SelfHolder089.Run()
+        End If
+        PageLayout.Invoke(Holder41.Invoke(grdUsers))
+        SaveUser(ResourceReader.ReadInt32(143980) <> 0)
+        SetControlsEnabled(ResourceReader.ReadInt32(143984) <> 0)
+        Holder029.Invoke(chkActive, ResourceReader.ReadInt32(143988) <> 0)
+        SlotHolder052.Invoke(chkActive, ResourceReader.ReadInt32(143992) <> 0)
+    End Sub
+
+    Private Function GetCheckedByte(ByRef checkBox As CheckBox) As Byte
+        If BoolConverter.Invoke(checkBox) Then
+            Return CByte(ResourceReader.ReadInt32(143996))
+        Else
+            Return CByte(ResourceReader.ReadInt32(144000))
+        End If
+    End Function
+
+    Private Sub OnSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        PageLayout.Invoke(Holder41.Invoke(grdUsers))
+        SaveUser(ResourceReader.ReadInt32(144004) <> 0)
+    End Sub
+
+    Private Sub OnKeyPressValidate(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        SlotHolder075.Invoke(txtFilter, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(144008), ResourceReader.ReadInt32(144012), CType(ResourceReader.ReadInt32(144016), CompareMethod)))
+        SlotHolder075.Invoke(txtFilter, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), StringTable2.GetString(10647), "", ResourceReader.ReadInt32(144020), ResourceReader.ReadInt32(144024), CType(ResourceReader.ReadInt32(144028), CompareMethod)))
+        SlotHolder075.Invoke(txtFilter, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(144032), ResourceReader.ReadInt32(144036), CType(ResourceReader.ReadInt32(144040), CompareMethod)))
+        If SlotHolder106.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), "", ResourceReader.ReadInt32(144044) <> 0) = ResourceReader.ReadInt32(144048) Or EmptyStringCheck.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter))) = ResourceReader.ReadInt32(144052) Then
+        ElseIf InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(144056) Then
+            LoginValidator.Invoke(e, ResourceReader.ReadInt32(144060) <> 0)
+            PageLayout.Invoke(Holder41.Invoke(grdUsers))
+            SaveUser(ResourceReader.ReadInt32(144064) <> 0)
+        End If
+    End Sub
+
+    Private Sub OnFormShown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        FormCloser.Invoke(Me)
+    End Sub
+
+    Private Sub OnCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _isEditing = ResourceReader.ReadInt32(144068) <> 0
+        SetControlsEnabled(ResourceReader.ReadInt32(144072) <> 0)
+        Dim focused As Boolean = Holder043.Invoke(txtUserName)
+    End Sub
+
+    Private Sub SetControlsEnabled(ByVal enabled As Boolean)
+        ExtraCharges.Invoke(btnSave, enabled)
+        ExtraCharges.Invoke(btnCancel, enabled)
+        ExtraCharges.Invoke(btnNew, If(enabled, 1, 0) = ResourceReader.ReadInt32(144076))
+        ExtraCharges.Invoke(btnEdit, If(enabled, 1, 0) = ResourceReader.ReadInt32(144080))
+        ExtraCharges.Invoke(btnDelete, If(enabled, 1, 0) = ResourceReader.ReadInt32(144084))
+        ExtraCharges.Invoke(btnClose, If(enabled, 1, 0) = ResourceReader.ReadInt32(144088))
+        If (If(enabled, 1, 0) = ResourceReader.ReadInt32(144092)) Then
+            SlotHolder075.Invoke(txtUserName, "")
+            SlotHolder075.Invoke(txtPassword, "")
+            SlotHolder075.Invoke(txtFullName, "")
+            Holder029.Invoke(txtUserName, ResourceReader.ReadInt32(144096) <> 0)
+            Holder029.Invoke(txtPassword, ResourceReader.ReadInt32(144100) <> 0)
+            Holder029.Invoke(txtFullName, ResourceReader.ReadInt32(144104) <> 0)
+            SlotHolder052.Invoke(chkActive, ResourceReader.ReadInt32(144108) <> 0)
+            Holder029.Invoke(chkActive, ResourceReader.ReadInt32(144112) <> 0)
+        Else
+            Holder029.Invoke(txtUserName, ResourceReader.ReadInt32(144116) <> 0)
+            Holder029.Invoke(txtPassword, ResourceReader.ReadInt32(144120) <> 0)
+            Holder029.Invoke(txtFullName, ResourceReader.ReadInt32(144124) <> 0)
+            Holder029.Invoke(chkActive, ResourceReader.ReadInt32(144128) <> 0)
+        End If
+    End Sub
+
+    Private Sub OnActiveChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SetControlsEnabled(ResourceReader.ReadInt32(144132) <> 0)
+    End Sub
+End Class

@@ -1,0 +1,82 @@
+Partial Public Class frmUser
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub OnUserEdited(sender As Object, e As System.EventArgs)
+        If GetCurrentRow(dgv1) Is Nothing Then Exit Sub
+        ' Editing your own record is refused before any control changes.
+        If GU("userid", GetCurrentRow(dgv1)) = gUserId Then
+            MessageBox.Show("You cannot edit your own detail!", gMsgTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        ' The mode is read before HandleFormLoad runs, so the states below follow the radio button
+        ' as it stood when the event fired.
+        Dim b As Boolean
+        b = rbView.Checked
+
+        HandleFormLoad(sender, e)
+        pnDtl.Enabled = Not b
+        tsBtnSave.Enabled = Not b
+        ' Delete and New stay enabled in both modes.
+        tsBtnDelete.Enabled = True
+        tsBtnCancel.Enabled = Not b
+
+        tsBtnNew.Enabled = True
+
+        ssRecord.Visible = Not b
+        lblEdit.Visible = Not b
+        lblSelect.Visible = b
+
+        ' The grid is usable only in view mode, so the selection cannot change during an edit.
+        dgv1.Enabled = b
+    End Sub
+
+    Private Sub OnFormIdle(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub HandleKeyDown2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        ' Key code 13 is Enter; it reloads and forces view mode.
+        If CInt(e.KeyCode) = 13 Then
+            HandleFormLoad(sender, e)
+            rbView.Checked = True
+        End If
+    End Sub
+
+    Private Sub HandleCellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+
+    End Sub
+
+    Private Sub HandleKeyPressFilterOne(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        If AscW(e.KeyChar) = 13 Then
+            ' Swallows the Enter character; the Down key moves focus on instead.
+            e.Handled = True
+            SendKeys.Send("{DOWN}")
+        End If
+    End Sub
+
+    Private Sub HandleKeyPressFilterTwo(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        If AscW(e.KeyChar) = 13 Then
+            e.Handled = True
+            SendKeys.Send("{DOWN}")
+        End If
+    End Sub
+
+    Private Sub HandleKeyPressFilterThree(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        If AscW(e.KeyChar) = 13 Then
+            e.Handled = True
+            SendKeys.Send("{DOWN}")
+        End If
+    End Sub
+
+    Private Sub HandleKeyPressFilterFour(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        If AscW(e.KeyChar) = 13 Then
+            e.Handled = True
+            SendKeys.Send("{DOWN}")
+        End If
+    End Sub
+
+    Private Sub OnFormAfterLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+End Class
