@@ -103,6 +103,14 @@ Namespace Global.Support
             Public Sequence As Byte
             Public Count As Integer
             Public IsDeleted As Boolean
+            ''' <summary>
+            ''' The settings row as DatabaseModule.LoadSettings reads it, one field per column in its order.
+            ''' </summary>
+            Public Setting01, Setting02, Setting03, Setting04, Setting05, Setting06, Setting07, Setting08, Setting10, Setting11, Setting16, Setting17, Setting24, Setting25, Setting26, Setting27, Setting32, Setting33, Setting34, Setting35 As String
+            Public Setting09, Setting52 As Integer
+            Public Setting12, Setting18, Setting19, Setting20, Setting21, Setting22, Setting23, Setting28, Setting29, Setting30, Setting31, Setting53 As Double
+            Public Setting13, Setting14, Setting15, Setting43, Setting47, Setting48, Setting49, Setting50, Setting51 As Byte
+            Public Setting36, Setting37, Setting38, Setting39, Setting40, Setting41, Setting42, Setting44, Setting45, Setting46 As Boolean
         End Structure
     End Module
 End Namespace

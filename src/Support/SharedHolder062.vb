@@ -1,0 +1,22 @@
+Namespace Global.Support
+Friend NotInheritable Class SharedHolder062
+    ''' <summary>
+    ''' The value as text (CStr); Nothing gives "".
+    ''' </summary>
+    Friend Shared Function Invoke(ByVal value As Object) As String
+        Return CStr(value)
+    End Function
+
+    Friend Shared Function Apply(ByVal value As Object) As String
+        Return Invoke(value)
+    End Function
+
+    Friend Shared Function [Call](ByVal value As Object) As String
+        Return Invoke(value)
+    End Function
+
+    Friend Shared Function Execute(ByVal value As Object) As String
+        Return Invoke(value)
+    End Function
+End Class
+End Namespace
