@@ -14,7 +14,7 @@ Public Class clsComboBoxData
                 DatabaseModule.Connection.Open()
             End If
 
-            sql = "" & strTable & "" & strFieldName
+            sql = "Select * From " & strTable & " Order By " & strFieldName
             DatabaseModule.Command = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
             DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
             myDatatable = New DataTable
@@ -42,7 +42,7 @@ Public Class clsComboBoxData
     ''' none matches.
     ''' </summary>
     Function PKComboBox(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing) As Integer
-        cmbCtrl.Text = Trim(cmbCtrl.Text.Replace("", ""))
+        cmbCtrl.Text = Trim(cmbCtrl.Text.Replace("'", ""))
         Dim intFound As Integer
         Dim intPK As Integer
         Dim Sql As String
@@ -52,7 +52,7 @@ Public Class clsComboBoxData
         If cmbCtrl.Text = "" Or cmbCtrl.Text.Length = 0 Or IsDBNull(cmbCtrl.Text) Then
             intPK = 0
         Else
-            Sql = "" & strTable & "" & strFieldName & "" & "?"
+            Sql = "Select * From " & strTable & " Where " & strFieldName & " = " & "?"
             If DatabaseModule.Connection.State = ConnectionState.Closed Then
                 DatabaseModule.Connection.Open()
             End If
@@ -62,7 +62,7 @@ Public Class clsComboBoxData
 
             ' A result of 0 counts as no match, so a stored key of 0 would get a new entry added.
             If intFound = 0 Then
-                SqlPK = "" & strFieldPK & "" & strTable
+                SqlPK = "Select " & strFieldPK & " From " & strTable & " Order By " & strFieldPK & " Desc"
                 If DatabaseModule.Connection.State = ConnectionState.Closed Then
                     DatabaseModule.Connection.Open()
                 End If
@@ -74,7 +74,7 @@ Public Class clsComboBoxData
                         With Cmd
                             .Connection = DatabaseModule.Connection
                             .CommandType = CommandType.Text
-                            .CommandText = "" & strTable & "" & strFieldName & "" & strFieldPK & ""
+                            .CommandText = "Insert Into " & strTable & " (" & strFieldName & ", " & strFieldPK & ") Values (?, ?)"
                             With .Parameters
                                 .Add("", OleDb.OleDbType.WChar).Value = cmbCtrl.Text
                                 ' OLE DB binds parameters by position and ignores names, so these
