@@ -1,10 +1,10 @@
 Namespace Global.Support
 Friend NotInheritable Class PolicyHolder
     ''' <summary>
-    ''' The text with every oldValue replaced by newValue (String.Replace; an empty oldValue throws).
+    ''' The text with every oldValue replaced by newValue (Replace): an empty oldValue leaves the text as it is, and an empty text gives Nothing.
     ''' </summary>
     Friend Shared Function Invoke(ByVal text As String, ByVal oldValue As String, ByVal newValue As String) As String
-        Return text.Replace(oldValue, newValue)
+        Return Strings.Replace(text, oldValue, newValue)
     End Function
 
     Friend Shared Function Apply(ByVal text As String, ByVal oldValue As String, ByVal newValue As String) As String
