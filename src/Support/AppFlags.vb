@@ -12,5 +12,37 @@ Friend NotInheritable Class AppFlags
     ''' When set, the main window closes without asking the user to confirm.
     ''' </summary>
     Friend Shared CloseCheck As Boolean
+    ''' <summary>
+    ''' The windows' own switches: which mode a window was opened in, what it is doing now.
+    ''' </summary>
+    Friend Shared AllowEdit, AllowNew, AlternateLookup, AlternateSearchEnabled As Boolean
+    Friend Shared blnMove, blnSearch, blnSearchBarcode, chkGroup, FAXFLAG, Flag As Boolean
+    Friend Shared FromItemText, InputRef, IsAddRequest, IsAlternateMode, IsBusy As Boolean
+    Friend Shared IsClosing, IsCustomerLookup, IsDetailOpen, IsEditing As Boolean
+    Friend Shared IsEditMode, IsLoading, IsLookupPending, IsModified As Boolean
+    Friend Shared IsMultiSelect, IsNavigating, IsNewInvoice, IsNewRecord As Boolean
+    Friend Shared IsOpeningDetail, IsProductLookup, IsProductSelection As Boolean
+    Friend Shared IsQuotationMode, IsReceiveForm, IsSaved, IsSelectionMode, IsSet As Boolean
+    Friend Shared LookupMode, ModeFlag, OpenedForEdit, OpenedFromLookup As Boolean
+    Friend Shared ProductLookup, SelectMode, sFirstEntry, SlipMode, StateFlag As Boolean
+    Friend Shared UseAlternateQuery, UseInvoiceDates, WorkspaceMode As Boolean
+
+    ''' <summary>
+    ''' The cash handed over and the change given back for the sale being printed.
+    ''' </summary>
+    Friend Shared CashAmount, ChangeAmount As Double
+    ''' <summary>
+    ''' Print margins and the offsets by which receipt layouts move their fields.
+    ''' </summary>
+    Friend Shared PrintMarginTop, PrintMarginBottom, PrintMarginLeft, PrintMarginRight As Double
+    Friend Shared Top5Layer1, Top5Layer2, Top6Layer1, Top6Layer2 As Double
+    Friend Shared MarginLeft, HeightAdjustment, VerticalOffset As Double
+    Friend Shared TopOffset As Single
+    ''' <summary>
+    ''' Choices and keys the windows pass to one another.
+    ''' </summary>
+    Friend Shared BranchFilter, CurrentMode, DefaultPrinter, EmployeeCode, IsCurrency As Integer
+    Friend Shared Mode, PaperMode, PaperSizeIndex, PrinterMode As Integer
+    Friend Shared CurrentFlag As Long
 End Class
 End Namespace
