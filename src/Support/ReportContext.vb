@@ -2,8 +2,8 @@ Namespace Global.Support
 ''' <summary>
 ''' The program's windows and session state, reached from any form or report. Each window member
 ''' is that window's default instance (the one My.Forms gives), so a report reads the values of the
-''' window that the user has open. The members of a window are declared with it, in a file named
-''' ReportContext.(window).vb, when that window is in the build.
+''' window that the user has open. A window's members are declared next to its pieces, in
+''' (window).ReportContext.vb, so that they come into the build with the window.
 ''' </summary>
 Friend NotInheritable Class ReportContext
     Friend Shared ReadOnly ActiveDocument As New OpenWindows()
