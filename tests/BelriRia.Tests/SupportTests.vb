@@ -4,8 +4,11 @@ Imports Support
 
 ''' <summary>
 ''' clsComboBoxData on a database file through DatabaseModule's connection, the table scripts the
-''' main window runs, and date rules of StringDateHelpers that need no hidden text.
+''' main window runs, and date rules of StringDateHelpers that need no hidden text. The connection
+''' is DatabaseModule's, shared by the whole program, so these tests run in the one collection that
+''' every test using it must join.
 ''' </summary>
+<Collection("DatabaseModule")>
 Public Class SupportTests
     Implements IDisposable
 
