@@ -3,5 +3,14 @@
 Namespace DevComponents.DotNetBar
     Public Class StyleManager
         Inherits System.ComponentModel.Component
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As System.ComponentModel.IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        Public Property ManagerStyle As eStyle = eStyle.Office2007Blue
     End Class
 End Namespace

@@ -1,0 +1,124 @@
+' Stand-in for the plain controls of DevComponents DotNetBar (LabelX, PanelEx, and in .Controls:
+' ProgressBarX, SlidePanel, DataGridViewX and its input and button columns), which no registry
+' here serves. Each is the matching Windows Forms control; style settings are kept and change
+' nothing in the drawing.
+Namespace DevComponents.DotNetBar
+    Public Class LabelX
+        Inherits Label
+
+        Public ReadOnly Property BackgroundStyle As New ElementStyle()
+        Public Property Style As eDotNetBarStyle = eDotNetBarStyle.StyleManagerControlled
+
+        ''' <summary>Horizontal placement of the text.</summary>
+        Public Property TextAlignment As StringAlignment
+            Get
+                Select Case TextAlign
+                    Case ContentAlignment.MiddleCenter
+                        Return StringAlignment.Center
+                    Case ContentAlignment.MiddleRight
+                        Return StringAlignment.Far
+                    Case Else
+                        Return StringAlignment.Near
+                End Select
+            End Get
+            Set(value As StringAlignment)
+                Select Case value
+                    Case StringAlignment.Center
+                        TextAlign = ContentAlignment.MiddleCenter
+                    Case StringAlignment.Far
+                        TextAlign = ContentAlignment.MiddleRight
+                    Case Else
+                        TextAlign = ContentAlignment.MiddleLeft
+                End Select
+            End Set
+        End Property
+    End Class
+
+    Public Class PanelEx
+        Inherits Panel
+
+        Public ReadOnly Property Style As New ItemStyle()
+        Public Property CanvasColor As Color = Color.Empty
+        Public Property ColorSchemeStyle As eDotNetBarStyle = eDotNetBarStyle.StyleManagerControlled
+        Public Property DisabledBackColor As Color = Color.Empty
+        Public Property ShowFocusRectangle As Boolean
+    End Class
+End Namespace
+
+Namespace DevComponents.DotNetBar.Controls
+    Public Class ProgressBarX
+        Inherits ProgressBar
+
+        Public ReadOnly Property BackgroundStyle As New ElementStyle()
+        Public Shadows Property Style As eDotNetBarStyle = eDotNetBarStyle.StyleManagerControlled
+    End Class
+
+    Public Class SlidePanel
+        Inherits Panel
+    End Class
+
+    Public Class DataGridViewX
+        Inherits DataGridView
+    End Class
+
+    ''' <summary>A text column for numbers between MinValue and MaxValue.</summary>
+    Public Class DataGridViewDoubleInputColumn
+        Inherits DataGridViewTextBoxColumn
+
+        Public Property MinValue As Double = Double.MinValue
+        Public Property MaxValue As Double = Double.MaxValue
+
+        Public Overrides Function Clone() As Object
+            Dim copy = DirectCast(MyBase.Clone(), DataGridViewDoubleInputColumn)
+            copy.MinValue = MinValue
+            copy.MaxValue = MaxValue
+            Return copy
+        End Function
+    End Class
+
+    ''' <summary>A text column for whole numbers between MinValue and MaxValue.</summary>
+    Public Class DataGridViewIntegerInputColumn
+        Inherits DataGridViewTextBoxColumn
+
+        Public Property MinValue As Integer = Integer.MinValue
+        Public Property MaxValue As Integer = Integer.MaxValue
+        Public Property Increment As Integer = 1
+
+        Public Overrides Function Clone() As Object
+            Dim copy = DirectCast(MyBase.Clone(), DataGridViewIntegerInputColumn)
+            copy.MinValue = MinValue
+            copy.MaxValue = MaxValue
+            copy.Increment = Increment
+            Return copy
+        End Function
+    End Class
+
+    Public Class DataGridViewDateTimeInputColumn
+        Inherits DataGridViewTextBoxColumn
+    End Class
+
+    Public Class DataGridViewButtonXColumn
+        Inherits DataGridViewButtonColumn
+    End Class
+
+    ''' <summary>A drop-down column; the combo box settings go to its editing control.</summary>
+    Public Class DataGridViewComboBoxExColumn
+        Inherits DataGridViewComboBoxColumn
+
+        Public Property DropDownStyle As ComboBoxStyle = ComboBoxStyle.DropDown
+        Public Property AutoCompleteMode As AutoCompleteMode = AutoCompleteMode.None
+        Public Property AutoCompleteSource As AutoCompleteSource = AutoCompleteSource.None
+        Public Property DropDownHeight As Integer = 106
+        Public Property IntegralHeight As Boolean = True
+
+        Public Overrides Function Clone() As Object
+            Dim copy = DirectCast(MyBase.Clone(), DataGridViewComboBoxExColumn)
+            copy.DropDownStyle = DropDownStyle
+            copy.AutoCompleteMode = AutoCompleteMode
+            copy.AutoCompleteSource = AutoCompleteSource
+            copy.DropDownHeight = DropDownHeight
+            copy.IntegralHeight = IntegralHeight
+            Return copy
+        End Function
+    End Class
+End Namespace
