@@ -49,8 +49,22 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class ProgressBarX
         Inherits ProgressBar
 
+        Private _value As Integer
+
         Public ReadOnly Property BackgroundStyle As New ElementStyle()
         Public Shadows Property Style As eDotNetBarStyle = eDotNetBarStyle.StyleManagerControlled
+
+        ''' <summary>Keeps the value that the code sets, also past Maximum (callers count on reading it
+        ''' back); the bar shows it within Minimum and Maximum.</summary>
+        Public Shadows Property Value As Integer
+            Get
+                Return _value
+            End Get
+            Set(value As Integer)
+                _value = value
+                MyBase.Value = Math.Max(Minimum, Math.Min(Maximum, value))
+            End Set
+        End Property
     End Class
 
     Public Class SlidePanel

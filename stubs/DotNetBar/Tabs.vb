@@ -1,5 +1,5 @@
-' Stand-in for the tab control of DevComponents DotNetBar (SuperTabControl, SuperTabControlPanel,
-' SuperTabItem, SuperTabStripSelectedTabChangedEventArgs), which no registry here serves. The tabs
+' Stand-in for the tab controls of DevComponents DotNetBar (SuperTabControl, SuperTabControlPanel,
+' SuperTabItem, SuperTabStripSelectedTabChangedEventArgs, TabStrip), which no registry here serves. The tabs
 ' show on a strip at the top; a click on one shows its attached panel, hides the others and
 ' raises SelectedTabChanged.
 Namespace DevComponents.DotNetBar
@@ -158,6 +158,11 @@ Namespace DevComponents.DotNetBar
             Dim button = TryCast(view, ToolStripButton)
             If button IsNot Nothing Then button.Checked = _selected
         End Sub
+    End Class
+
+    ''' <summary>A strip of tabs; the program names it only in an Imports.</summary>
+    Public Class TabStrip
+        Inherits TabControl
     End Class
 
     Public Class SuperTabControlPanel
