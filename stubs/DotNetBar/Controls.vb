@@ -75,9 +75,42 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits DataGridView
     End Class
 
-    ''' <summary>A text column for numbers between MinValue and MaxValue.</summary>
+    ''' <summary>A text cell whose column limits the values typed into it.</summary>
+    Friend Class RangeInputCell
+        Inherits DataGridViewTextBoxCell
+
+        ''' <summary>Numbers for the number columns, so typed text is parsed into them.</summary>
+        Public Overrides ReadOnly Property ValueType As Type
+            Get
+                If TypeOf OwningColumn Is DataGridViewDoubleInputColumn Then Return GetType(Double)
+                If TypeOf OwningColumn Is DataGridViewIntegerInputColumn Then Return GetType(Integer)
+                Return MyBase.ValueType
+            End Get
+        End Property
+
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle,
+                formattedValueTypeConverter As System.ComponentModel.TypeConverter,
+                valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            Dim value = MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+            Dim doubleColumn = TryCast(OwningColumn, DataGridViewDoubleInputColumn)
+            If doubleColumn IsNot Nothing AndAlso TypeOf value Is Double Then
+                Return Math.Max(doubleColumn.MinValue, Math.Min(doubleColumn.MaxValue, CDbl(value)))
+            End If
+            Dim integerColumn = TryCast(OwningColumn, DataGridViewIntegerInputColumn)
+            If integerColumn IsNot Nothing AndAlso TypeOf value Is Integer Then
+                Return Math.Max(integerColumn.MinValue, Math.Min(integerColumn.MaxValue, CInt(value)))
+            End If
+            Return value
+        End Function
+    End Class
+
+    ''' <summary>A column of numbers; a typed value is held between MinValue and MaxValue.</summary>
     Public Class DataGridViewDoubleInputColumn
         Inherits DataGridViewTextBoxColumn
+
+        Public Sub New()
+            CellTemplate = New RangeInputCell()
+        End Sub
 
         Public Property MinValue As Double = Double.MinValue
         Public Property MaxValue As Double = Double.MaxValue
@@ -90,9 +123,13 @@ Namespace DevComponents.DotNetBar.Controls
         End Function
     End Class
 
-    ''' <summary>A text column for whole numbers between MinValue and MaxValue.</summary>
+    ''' <summary>A column of whole numbers; a typed value is held between MinValue and MaxValue.</summary>
     Public Class DataGridViewIntegerInputColumn
         Inherits DataGridViewTextBoxColumn
+
+        Public Sub New()
+            CellTemplate = New RangeInputCell()
+        End Sub
 
         Public Property MinValue As Integer = Integer.MinValue
         Public Property MaxValue As Integer = Integer.MaxValue
