@@ -34,6 +34,11 @@ Namespace DevComponents.DotNetBar
             If IsHandleCreated Then Rebuild() Else _dirty = True
         End Sub
 
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            Strip.Font = Font
+        End Sub
+
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             If _dirty OrElse Strip.Items.Count = 0 Then Rebuild()
