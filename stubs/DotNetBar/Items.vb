@@ -33,36 +33,9 @@ Namespace DevComponents.DotNetBar
             Changed()
         End Sub
 
-        Protected Overrides Sub SetItem(index As Integer, item As BaseItem)
-            Detach(Me(index))
-            MyBase.SetItem(index, item)
-            Attach(item)
-            Changed()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            Detach(Me(index))
-            MyBase.RemoveItem(index)
-            Changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            For Each item As BaseItem In Me
-                Detach(item)
-            Next
-            MyBase.ClearItems()
-            Changed()
-        End Sub
-
         Private Sub Attach(item As BaseItem)
             item.ParentItem = TryCast(_owner, BaseItem)
             item.Host = TryCast(_owner, IItemHost)
-            item.OnAttached()
-        End Sub
-
-        Private Sub Detach(item As BaseItem)
-            item.ParentItem = Nothing
-            item.Host = Nothing
         End Sub
 
         Private Sub Changed()
@@ -163,9 +136,6 @@ Namespace DevComponents.DotNetBar
             End Get
         End Property
 
-        Friend Overridable Sub OnAttached()
-        End Sub
-
         ''' <summary>Sub items, groups or the kind of view changed: the host builds its view again.</summary>
         Friend Sub StructureChanged()
             Dim h = RootHost
@@ -185,7 +155,6 @@ Namespace DevComponents.DotNetBar
         Friend Overridable Sub AddViews(target As ToolStripItemCollection, inMenu As Boolean)
             If _beginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator())
             Dim view = CreateView(inMenu)
-            If view Is Nothing Then Return
             _views.Add(view)
             AddHandler view.Disposed, Sub(s, e) _views.Remove(DirectCast(s, ToolStripItem))
             ApplyTo(view)
@@ -193,8 +162,7 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Protected Overridable Function CreateView(inMenu As Boolean) As ToolStripItem
-            Dim view As New ToolStripLabel()
-            Return view
+            Return New ToolStripLabel()
         End Function
 
         ''' <summary>Copies the item's state onto one of its views.</summary>
