@@ -10,6 +10,7 @@ Namespace DevComponents.DotNetBar
         Private _dirty As Boolean
 
         Protected Sub New(strip As ToolStrip)
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             Me.Strip = strip
             Items = New SubItemsCollection(Me)
             strip.GripStyle = ToolStripGripStyle.Hidden

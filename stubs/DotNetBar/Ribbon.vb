@@ -11,6 +11,7 @@ Namespace DevComponents.DotNetBar
         Private _dirty As Boolean
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             Items = New SubItemsCollection(Me)
             _strip.GripStyle = ToolStripGripStyle.Hidden
             _strip.Dock = DockStyle.Top

@@ -25,7 +25,7 @@ Namespace DevComponents.DotNetBar
 
     Public Class SuperTabControl
         Inherits Control
-        Implements IItemHost
+        Implements IItemHost, System.ComponentModel.ISupportInitialize
 
         Private ReadOnly _strip As New ToolStrip()
         Private _selectedIndex As Integer = -1
@@ -33,6 +33,7 @@ Namespace DevComponents.DotNetBar
         Public Event SelectedTabChanged As EventHandler(Of SuperTabStripSelectedTabChangedEventArgs)
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             Tabs = New SubItemsCollection(Me)
             _strip.GripStyle = ToolStripGripStyle.Hidden
             _strip.Dock = DockStyle.Top
@@ -111,6 +112,13 @@ Namespace DevComponents.DotNetBar
             MyBase.OnControlAdded(e)
             If e.Control Is _strip Then Return
             _strip.SendToBack()
+            ShowSelected()
+        End Sub
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
             ShowSelected()
         End Sub
     End Class
