@@ -32,6 +32,12 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Private Sub ItemsChanged() Implements IItemHost.ItemsChanged
+            OnItemsChanged()
+        End Sub
+
+        ''' <summary>An item came or changed its sub items or groups: the strip is built again, at once
+        ''' if the control has its window, else when it gets it.</summary>
+        Protected Overridable Sub OnItemsChanged()
             If IsHandleCreated Then Rebuild() Else _dirty = True
         End Sub
 
@@ -46,7 +52,7 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         ''' <summary>Puts the views of all items on the strip anew.</summary>
-        Protected Overridable Sub Rebuild()
+        Private Sub Rebuild()
             _dirty = False
             Strip.SuspendLayout()
             Dim old = Strip.Items.Cast(Of ToolStripItem)().ToArray()

@@ -1,24 +1,16 @@
 ' Stand-in for the ribbon of DevComponents DotNetBar (RibbonControl, RibbonTabItem, RibbonPanel),
-' which no registry here serves. The ribbon shows its items on a strip at its top; a click on a
-' tab checks it and shows that tab's panel below the strip, hiding the other tabs' panels.
+' which no registry here serves. The ribbon shows its items on a strip at its top, as the bars do;
+' a click on a tab checks it and shows that tab's panel below the strip, hiding the other tabs'
+' panels.
 Namespace DevComponents.DotNetBar
     Public Class RibbonControl
-        Inherits Control
-        Implements IItemHost
+        Inherits ItemControl
 
-        Private ReadOnly _strip As New ToolStrip()
         Private _selected As RibbonTabItem
-        Private _dirty As Boolean
 
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-            Items = New SubItemsCollection(Me)
-            _strip.GripStyle = ToolStripGripStyle.Hidden
-            _strip.Dock = DockStyle.Top
-            Controls.Add(_strip)
+            MyBase.New(New ToolStrip())
         End Sub
-
-        Public ReadOnly Property Items As SubItemsCollection
 
         Protected Overrides ReadOnly Property DefaultSize As Size
             Get
@@ -33,9 +25,8 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As RibbonTabItem)
                 _selected = value
-                For Each item As BaseItem In Items
-                    Dim tab = TryCast(item, RibbonTabItem)
-                    If tab IsNot Nothing Then tab.SetChecked(tab Is value)
+                For Each tabItem In Items.OfType(Of RibbonTabItem)()
+                    tabItem.SetChecked(tabItem Is value)
                 Next
                 UpdatePanels()
             End Set
@@ -43,9 +34,8 @@ Namespace DevComponents.DotNetBar
 
         ''' <summary>Shows the selected tab's panel and hides the other tabs' panels.</summary>
         Friend Sub UpdatePanels()
-            For Each item As BaseItem In Items
-                Dim tab = TryCast(item, RibbonTabItem)
-                If tab IsNot Nothing AndAlso tab.Panel IsNot Nothing AndAlso tab IsNot _selected Then tab.Panel.Visible = False
+            For Each tabItem In Items.OfType(Of RibbonTabItem)()
+                If tabItem.Panel IsNot Nothing AndAlso tabItem IsNot _selected Then tabItem.Panel.Visible = False
             Next
             If _selected IsNot Nothing AndAlso _selected.Panel IsNot Nothing Then
                 _selected.Panel.Visible = True
@@ -53,39 +43,17 @@ Namespace DevComponents.DotNetBar
             End If
         End Sub
 
-        Private Sub ItemsChanged() Implements IItemHost.ItemsChanged
+        ''' <summary>Without a selected tab, the first checked tab, or else the first tab, is selected.</summary>
+        Protected Overrides Sub OnItemsChanged()
             If _selected Is Nothing OrElse Not Items.Contains(_selected) Then
-                Dim firstTab = Items.OfType(Of RibbonTabItem)().FirstOrDefault(Function(t) t.Checked)
-                If firstTab Is Nothing Then firstTab = Items.OfType(Of RibbonTabItem)().FirstOrDefault()
-                SelectedRibbonTabItem = firstTab
+                Dim tabs = Items.OfType(Of RibbonTabItem)()
+                SelectedRibbonTabItem = If(tabs.FirstOrDefault(Function(t) t.Checked), tabs.FirstOrDefault())
             End If
-            If IsHandleCreated Then Rebuild() Else _dirty = True
+            MyBase.OnItemsChanged()
         End Sub
 
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            If _dirty OrElse _strip.Items.Count = 0 Then Rebuild()
-        End Sub
-
-        Private Sub Rebuild()
-            _dirty = False
-            _strip.SuspendLayout()
-            Dim old = _strip.Items.Cast(Of ToolStripItem)().ToArray()
-            _strip.Items.Clear()
-            For Each view In old
-                view.Dispose()
-            Next
-            For Each item As BaseItem In Items
-                item.AddViews(_strip.Items, False)
-            Next
-            _strip.ResumeLayout()
-        End Sub
-
-        ''' <summary>The tab strip docks first; the panels fill the space below it.</summary>
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
-            If e.Control Is _strip Then Return
-            _strip.SendToBack()
             If TypeOf e.Control Is RibbonPanel Then UpdatePanels()
         End Sub
     End Class

@@ -1,7 +1,7 @@
 ' Stand-in for the tab controls of DevComponents DotNetBar (SuperTabControl, SuperTabControlPanel,
-' SuperTabItem, SuperTabStripSelectedTabChangedEventArgs, TabStrip), which no registry here serves. The tabs
-' show on a strip at the top; a click on one shows its attached panel, hides the others and
-' raises SelectedTabChanged.
+' SuperTabItem, SuperTabStripSelectedTabChangedEventArgs, TabStrip), which no registry here
+' serves. The tabs show on a strip at the top; a click on one shows its attached panel, hides the
+' others and raises SelectedTabChanged.
 Namespace DevComponents.DotNetBar
     Public Class SuperTabStripSelectedTabChangedEventArgs
         Inherits EventArgs
@@ -23,24 +23,25 @@ Namespace DevComponents.DotNetBar
         Public ReadOnly Property MenuBox As New BaseItem()
     End Class
 
+    ''' <summary>The tabs show on a strip at the top, as a bar's items do; the panels fill the space below.</summary>
     Public Class SuperTabControl
-        Inherits Control
-        Implements IItemHost, System.ComponentModel.ISupportInitialize
+        Inherits ItemControl
+        Implements System.ComponentModel.ISupportInitialize
 
-        Private ReadOnly _strip As New ToolStrip()
         Private _selectedIndex As Integer = -1
 
         Public Event SelectedTabChanged As EventHandler(Of SuperTabStripSelectedTabChangedEventArgs)
 
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-            Tabs = New SubItemsCollection(Me)
-            _strip.GripStyle = ToolStripGripStyle.Hidden
-            _strip.Dock = DockStyle.Top
-            Controls.Add(_strip)
+            MyBase.New(New ToolStrip())
         End Sub
 
         Public ReadOnly Property Tabs As SubItemsCollection
+            Get
+                Return Items
+            End Get
+        End Property
+
         Public ReadOnly Property ControlBox As New SuperTabControlBox()
         Public Property TabFont As Font
         Public Property SelectedTabFont As Font
@@ -94,24 +95,14 @@ Namespace DevComponents.DotNetBar
             End If
         End Sub
 
-        Private Sub ItemsChanged() Implements IItemHost.ItemsChanged
-            Dim old = _strip.Items.Cast(Of ToolStripItem)().ToArray()
-            _strip.Items.Clear()
-            For Each view In old
-                view.Dispose()
-            Next
-            For Each item As BaseItem In Tabs
-                item.AddViews(_strip.Items, False)
-            Next
+        Protected Overrides Sub OnItemsChanged()
             If _selectedIndex < 0 AndAlso Tabs.Count > 0 Then _selectedIndex = 0
             ShowSelected()
+            MyBase.OnItemsChanged()
         End Sub
 
-        ''' <summary>The tab strip docks first; the panels fill the space below it.</summary>
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
-            If e.Control Is _strip Then Return
-            _strip.SendToBack()
             ShowSelected()
         End Sub
 
