@@ -91,6 +91,11 @@ Namespace DevExpress.Utils
         End Property
     End Class
 
+    ''' <summary>Shows hints for the controls it is given to; it keeps its settings.</summary>
+    Public Class ToolTipController
+        Inherits System.ComponentModel.Component
+    End Class
+
     ''' <summary>Mouse arguments raised by grid views.</summary>
     Public Class DXMouseEventArgs
         Inherits MouseEventArgs

@@ -107,7 +107,26 @@ Namespace DevExpress.XtraEditors.Controls
 End Namespace
 
 Namespace DevExpress.XtraEditors.Repository
+    ''' <summary>Settings of an in-place editor for grid columns.</summary>
+    Public Class RepositoryItem
+        Inherits System.ComponentModel.Component
+
+        Public Property AutoHeight As Boolean = True
+
+        ''' <summary>The control that last edited a cell of a column using this item.</summary>
+        Public Property Handler As Control
+    End Class
+
     Public Class RepositoryItemTextEdit
+        Inherits RepositoryItem
+    End Class
+
+    Public Class RepositoryItemMemoEdit
+        Inherits RepositoryItem
+    End Class
+
+    Public Class RepositoryItemComboBox
+        Inherits RepositoryItem
     End Class
 
     ''' <summary>Settings of a LookUpEdit; ReadOnly stops the user from changing its choice.</summary>

@@ -84,6 +84,12 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
+        Public ReadOnly Property DefaultView As BaseView
+            Get
+                Return _mainView
+            End Get
+        End Property
+
         ''' <summary>Writes the shown rows to an Excel 97-2003 file.</summary>
         Public Sub ExportToXls(ByVal filePath As String)
             XtraPrinting.SheetWriter.Write(filePath, CurrentDocument(), False)
@@ -273,6 +279,23 @@ End Namespace
 Namespace DevExpress.XtraGrid.Columns
     Public Class GridColumnSummaryItem
         Inherits GridSummaryItem
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal summaryType As SummaryItemType, ByVal fieldName As String, ByVal displayFormat As String)
+            MyBase.New(summaryType, fieldName, displayFormat)
+        End Sub
+    End Class
+
+    Public Class GridColumnSummaryItemCollection
+        Inherits List(Of GridColumnSummaryItem)
+
+        Public Shadows Function Add(ByVal summaryType As SummaryItemType, ByVal fieldName As String, ByVal displayFormat As String) As GridColumnSummaryItem
+            Dim item As New GridColumnSummaryItem(summaryType, fieldName, displayFormat)
+            MyBase.Add(item)
+            Return item
+        End Function
     End Class
 
     Public Class OptionsColumn
@@ -303,6 +326,31 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property AppearanceHeader As New AppearanceObject
         Public ReadOnly Property OptionsColumn As New OptionsColumn
         Public ReadOnly Property SummaryItem As New GridColumnSummaryItem
+        Public ReadOnly Property Summary As New GridColumnSummaryItemCollection
+        Public Property GroupIndex As Integer = -1
+
+        ''' <summary>The in-place editor for the column's cells; kept with the column.</summary>
+        Public Property ColumnEdit As XtraEditors.Repository.RepositoryItem
+
+        ''' <summary>The header's alignment, kept in AppearanceHeader.</summary>
+        Public Property HeaderAlignment As HorzAlignment
+            Get
+                Return AppearanceHeader.TextOptions.HAlignment
+            End Get
+            Set(ByVal value As HorzAlignment)
+                AppearanceHeader.TextOptions.HAlignment = value
+            End Set
+        End Property
+
+        ''' <summary>The editing control of a cell of this column while one is edited, else Nothing.</summary>
+        Public ReadOnly Property FocusedEditor As Control
+            Get
+                If View Is Nothing OrElse View.GridControl Is Nothing Then Return Nothing
+                Dim t = View.GridControl.Table
+                If t.IsCurrentCellInEditMode AndAlso t.CurrentCell IsNot Nothing AndAlso t.Columns(t.CurrentCell.ColumnIndex).Tag Is Me Then Return t.EditingControl
+                Return Nothing
+            End Get
+        End Property
 
         Public Property Caption As String
             Get
@@ -420,6 +468,12 @@ Namespace DevExpress.XtraGrid.Columns
 
         Public Function ColumnByName(ByVal name As String) As GridColumn
             Return Me.FirstOrDefault(Function(c) String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase))
+        End Function
+
+        Public Overloads Function Add() As GridColumn
+            Dim col As New GridColumn
+            Add(col)
+            Return col
         End Function
 
         Public Function AddField(ByVal fieldName As String) As GridColumn

@@ -82,6 +82,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler t.CurrentCellChanged, AddressOf OnCurrentCellChanged
             AddHandler t.ColumnHeaderMouseClick, AddressOf OnHeaderClick
             AddHandler t.ColumnWidthChanged, AddressOf OnColumnWidthChanged
+            AddHandler t.EditingControlShowing, AddressOf OnEditingControlShowing
             AddHandler t.Click, Sub(s, e) If grid.MainView Is Me Then RaiseEvent Click(Me, New DXMouseEventArgs(New MouseEventArgs(Control.MouseButtons, 1, t.PointToClient(Control.MousePosition).X, t.PointToClient(Control.MousePosition).Y, 0)))
             AddHandler t.DoubleClick, Sub(s, e) If grid.MainView Is Me Then RaiseEvent DoubleClick(Me, New DXMouseEventArgs(New MouseEventArgs(Control.MouseButtons, 2, t.PointToClient(Control.MousePosition).X, t.PointToClient(Control.MousePosition).Y, 0)))
             AddHandler t.MouseDown, Sub(s, e) If grid.MainView Is Me Then RaiseEvent MouseDown(Me, New DXMouseEventArgs(e))
@@ -582,6 +583,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             RefreshData()
         End Sub
 
+        Private Sub OnEditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
+            Dim t = Table
+            If GridControl.MainView IsNot Me OrElse t.CurrentCell Is Nothing Then Return
+            Dim col = TryCast(t.Columns(t.CurrentCell.ColumnIndex).Tag, GridColumn)
+            If col IsNot Nothing AndAlso col.ColumnEdit IsNot Nothing Then col.ColumnEdit.Handler = e.Control
+        End Sub
+
         Private Sub OnColumnWidthChanged(ByVal sender As Object, ByVal e As DataGridViewColumnEventArgs)
             If _updating = 0 AndAlso GridControl.MainView Is Me Then
                 Dim col = TryCast(e.Column.Tag, GridColumn)
@@ -600,6 +608,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         None
         CellFocus
         RowFocus
+        RowFullFocus
     End Enum
 
     Public Enum GroupFooterShowMode
@@ -744,6 +753,30 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property DetailHeight As Integer
         Public Property FixedLineWidth As Integer
         Public Property Text As String = String.Empty
+        Public Property IndicatorWidth As Integer = -1
+        Public Property GroupPanelText As String = String.Empty
+        Public Property GroupFormat As String = String.Empty
+        Public Property WorkAreaMinWidth As Integer
+        Public Property BestFitMaxRowCount As Integer = -1
+        Public Property ToolTipController As ToolTipController
+
+        Public Property DrawFocusRectStyle As DrawFocusRectStyle
+            Get
+                Return FocusRectStyle
+            End Get
+            Set(ByVal value As DrawFocusRectStyle)
+                FocusRectStyle = value
+            End Set
+        End Property
+
+        Public Property GroupFooterShowMode As GroupFooterShowMode
+            Get
+                Return OptionsView.GroupFooterShowMode
+            End Get
+            Set(ByVal value As GroupFooterShowMode)
+                OptionsView.GroupFooterShowMode = value
+            End Set
+        End Property
 
         Public Sub New()
         End Sub
@@ -771,6 +804,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             t.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
             t.RowHeadersVisible = OptionsView.ShowIndicator
             t.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            If IndicatorWidth > 0 Then t.RowHeadersWidth = Math.Max(4, IndicatorWidth)
             If RowHeight > 0 Then t.RowTemplate.Height = RowHeight
             If ColumnPanelRowHeight > 0 Then
                 t.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
@@ -783,11 +817,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Not OptionsView.ShowFooter Then Return String.Empty
             Dim parts As New List(Of String)
             For Each c In ShownColumns()
-                Dim s = c.SummaryItem
-                If s.SummaryType = SummaryItemType.None OrElse s.SummaryType = SummaryItemType.Custom Then Continue For
-                Dim col = If(s.FieldName <> "", Columns.ColumnByFieldName(s.FieldName), c)
-                If col Is Nothing Then col = c
-                parts.Add(c.GetCaption() & ": " & s.Format(s.Compute(ColumnValues(col))))
+                For Each s In New GridSummaryItem() {c.SummaryItem}.Concat(c.Summary)
+                    If s.SummaryType = SummaryItemType.None OrElse s.SummaryType = SummaryItemType.Custom Then Continue For
+                    Dim col = If(s.FieldName <> "", Columns.ColumnByFieldName(s.FieldName), c)
+                    If col Is Nothing Then col = c
+                    parts.Add(c.GetCaption() & ": " & s.Format(s.Compute(ColumnValues(col))))
+                Next
             Next
             Return String.Join("    ", parts)
         End Function
@@ -818,6 +853,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             Return info
         End Function
+
+        Public Sub Focus()
+            If GridControl IsNot Nothing Then GridControl.Table.Focus()
+        End Sub
 
         ''' <summary>The table shows no groups, so there is nothing to expand or ungroup.</summary>
         Public Sub ExpandAllGroups()
