@@ -54,6 +54,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _view As DataView
         Private _list As IList
         Private _focused As Integer = -1
+        Private _focusPending As Boolean
         Private _updating As Integer
         Private _filter As String = String.Empty
         Private ReadOnly _unbound As New Dictionary(Of Object, Dictionary(Of GridColumn, Object))
@@ -83,6 +84,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler t.ColumnHeaderMouseClick, AddressOf OnHeaderClick
             AddHandler t.ColumnWidthChanged, AddressOf OnColumnWidthChanged
             AddHandler t.EditingControlShowing, AddressOf OnEditingControlShowing
+            ' The table picks its first cell when it is first shown; a row focused before that is put back.
+            AddHandler t.Paint, Sub(s, e)
+                                    If Not _focusPending OrElse grid.MainView IsNot Me Then Return
+                                    _focusPending = False
+                                    If IsValidRowHandle(_focused) Then t.BeginInvoke(New MethodInvoker(Sub() MoveCurrentRow(t, _focused)))
+                                End Sub
             AddHandler t.Click, Sub(s, e) If grid.MainView Is Me Then RaiseEvent Click(Me, New DXMouseEventArgs(New MouseEventArgs(Control.MouseButtons, 1, t.PointToClient(Control.MousePosition).X, t.PointToClient(Control.MousePosition).Y, 0)))
             AddHandler t.DoubleClick, Sub(s, e) If grid.MainView Is Me Then RaiseEvent DoubleClick(Me, New DXMouseEventArgs(New MouseEventArgs(Control.MouseButtons, 2, t.PointToClient(Control.MousePosition).X, t.PointToClient(Control.MousePosition).Y, 0)))
             AddHandler t.MouseDown, Sub(s, e) If grid.MainView Is Me Then RaiseEvent MouseDown(Me, New DXMouseEventArgs(e))
@@ -399,18 +406,30 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _focused = value
                 Dim t = Table
                 If t Is Nothing OrElse GridControl.MainView IsNot Me Then Return
+                If Not t.IsHandleCreated OrElse Not t.Visible Then _focusPending = True
                 If IsValidRowHandle(value) AndAlso t.Columns.Count > 0 AndAlso value < t.RowCount Then
-                    Dim colIndex = If(t.CurrentCell Is Nothing, t.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index, t.CurrentCell.ColumnIndex)
-                    t.CurrentCell = t(colIndex, value)
+                    MoveCurrentRow(t, value)
                 ElseIf Not IsValidRowHandle(value) Then
                     t.ClearSelection()
                 End If
             End Set
         End Property
 
+        ''' <summary>Makes the given row the table's current row, keeping the current column.</summary>
+        Private Sub MoveCurrentRow(ByVal t As DataGridView, ByVal rowIndex As Integer)
+            Dim colIndex = If(t.CurrentCell Is Nothing, 0, t.CurrentCell.ColumnIndex)
+            _updating += 1
+            Try
+                t.CurrentCell = t(colIndex, rowIndex)
+            Catch ex As InvalidOperationException
+            Finally
+                _updating -= 1
+            End Try
+        End Sub
+
         Private Sub OnCurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
             Dim t = Table
-            If _updating = 0 AndAlso t.CurrentCell IsNot Nothing AndAlso GridControl.MainView Is Me Then _focused = t.CurrentCell.RowIndex
+            If _updating = 0 AndAlso Not _focusPending AndAlso t.CurrentCell IsNot Nothing AndAlso GridControl.MainView Is Me Then _focused = t.CurrentCell.RowIndex
         End Sub
 
         ''' <summary>The handles of the selected rows, in ascending order.</summary>
@@ -527,9 +546,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Next
                 ApplyOptions(t)
                 t.RowCount = RowCount
-                If IsValidRowHandle(_focused) AndAlso t.Columns.Count > 0 Then
-                    t.CurrentCell = t(t.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index, _focused)
-                End If
+                If IsValidRowHandle(_focused) AndAlso t.Columns.Count > 0 Then MoveCurrentRow(t, _focused)
                 Dim footer = FooterText()
                 GridControl.Footer.Text = footer
                 GridControl.Footer.Visible = footer <> ""
