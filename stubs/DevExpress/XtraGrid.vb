@@ -310,7 +310,7 @@ Namespace DevExpress.XtraGrid.Columns
         Inherits Component
 
         Friend View As ColumnView
-        Private _visible As Boolean = True
+        Private _visible As Boolean
         Private _visibleIndex As Integer = -1
         Private _width As Integer = 75
         Private _sortOrder As ColumnSortOrder = ColumnSortOrder.None

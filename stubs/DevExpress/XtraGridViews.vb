@@ -159,6 +159,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub RefreshData()
             Dim ds = If(GridControl Is Nothing, Nothing, GridControl.DataSource)
             Dim table = SourceTable(ds)
+            If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf OnListChanged
+            If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             _view = Nothing
             _list = Nothing
             If table IsNot Nothing Then
@@ -178,10 +180,17 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim sort = SortString(table)
                 If sort = "" AndAlso TypeOf ds Is DataView Then sort = DirectCast(ds, DataView).Sort
                 _view.Sort = sort
+                AddHandler _view.ListChanged, AddressOf OnListChanged
             Else
                 _list = SourceList(ds)
+                If TypeOf _list Is IBindingList Then AddHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             End If
             UpdateTable()
+        End Sub
+
+        ''' <summary>Rows added, removed or changed in the data source show at once.</summary>
+        Private Sub OnListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If _updating = 0 Then UpdateTable()
         End Sub
 
         Private Function SortString(ByVal table As DataTable) As String
@@ -500,7 +509,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Visible columns in their visible order.</summary>
         Friend Function ShownColumns() As List(Of GridColumn)
-            Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
+            Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) If(c.VisibleIndex < 0, Integer.MaxValue, c.VisibleIndex)).ToList()
         End Function
 
         ''' <summary>Called when a column changes; rebuilds what the table shows.</summary>
