@@ -65,6 +65,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
         Public Event MouseDown As MouseEventHandler
+        Public Event MouseDoubleClick As MouseEventHandler
+        Public Event KeyDown As KeyEventHandler
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
@@ -93,6 +95,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler t.Click, Sub(s, e) If grid.MainView Is Me Then RaiseEvent Click(Me, New DXMouseEventArgs(New MouseEventArgs(Control.MouseButtons, 1, t.PointToClient(Control.MousePosition).X, t.PointToClient(Control.MousePosition).Y, 0)))
             AddHandler t.DoubleClick, Sub(s, e) If grid.MainView Is Me Then RaiseEvent DoubleClick(Me, New DXMouseEventArgs(New MouseEventArgs(Control.MouseButtons, 2, t.PointToClient(Control.MousePosition).X, t.PointToClient(Control.MousePosition).Y, 0)))
             AddHandler t.MouseDown, Sub(s, e) If grid.MainView Is Me Then RaiseEvent MouseDown(Me, New DXMouseEventArgs(e))
+            AddHandler t.MouseDoubleClick, Sub(s, e) If grid.MainView Is Me Then RaiseEvent MouseDoubleClick(Me, New DXMouseEventArgs(e))
+            AddHandler t.KeyDown, Sub(s, e) If grid.MainView Is Me Then RaiseEvent KeyDown(Me, e)
         End Sub
 
         Friend Overrides Sub OnDataSourceChanged()
