@@ -4,7 +4,6 @@
 ' focused and selected rows, sorting, the filter string and the summaries, all computed from the
 ' rows of the data source.
 Imports System.ComponentModel
-Imports System.Text.RegularExpressions
 Imports DevExpress.Data
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
