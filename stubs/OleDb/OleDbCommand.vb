@@ -4,7 +4,7 @@ Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
     Public Class OleDbCommand
-        Implements IDisposable
+        Inherits ComponentModel.Component
 
         Public Property CommandText As String = ""
         Public Property CommandType As CommandType = CommandType.Text
@@ -57,8 +57,5 @@ Namespace Global.System.Data.OleDb
             Dim cmd As SqliteCommand = CreateSqliteCommand()
             Return New OleDbDataReader(cmd.ExecuteReader(), cmd)
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
     End Class
 End Namespace

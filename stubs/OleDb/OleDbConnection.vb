@@ -5,7 +5,7 @@ Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
-        Implements IDisposable
+        Inherits ComponentModel.Component
 
         Private _connectionString As String = ""
         Friend Inner As SqliteConnection
@@ -67,9 +67,10 @@ Namespace Global.System.Data.OleDb
             If Inner IsNot Nothing Then Inner.Close()
         End Sub
 
-        Public Sub Dispose() Implements IDisposable.Dispose
-            If Inner IsNot Nothing Then Inner.Dispose()
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso Inner IsNot Nothing Then Inner.Dispose()
             Inner = Nothing
+            MyBase.Dispose(disposing)
         End Sub
 
         ''' <summary>

@@ -4,7 +4,7 @@ Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
-        Implements IDisposable
+        Inherits ComponentModel.Component
 
         Public Property SelectCommand As OleDbCommand
 
@@ -45,8 +45,5 @@ Namespace Global.System.Data.OleDb
                 If wasClosed Then connection.Close()
             End Try
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
     End Class
 End Namespace
