@@ -1,0 +1,14 @@
+Namespace Global.Support
+''' <summary>
+''' The program's windows and session state, reached from any form or report. Each window member
+''' is that window's default instance (the one My.Forms gives), so a report reads the values of the
+''' window that the user has open. A window's members are declared next to its pieces, in
+''' (window).ReportContext.vb, so that they come into the build with the window.
+''' </summary>
+Friend NotInheritable Class ReportContext
+    Friend Shared ReadOnly ActiveDocument As New OpenWindows()
+
+    Partial Friend NotInheritable Class OpenWindows
+    End Class
+End Class
+End Namespace
