@@ -18,14 +18,14 @@ Partial Public Class frmMain
     Friend WithEvents CompactItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents Worker As System.ComponentModel.BackgroundWorker
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Unload(Me)
     End Sub
 
     ''' <summary>
     ''' Raised only when closing was not cancelled in OnFormClosing.
     ''' </summary>
-    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Unload(ReportContext.ActiveDocument.currentUser)
         LogoutCheck(Me)
         SaveWindowSettings(Me)
@@ -36,7 +36,7 @@ Partial Public Class frmMain
     ''' Runs before FormClosed. When AppFlags.CloseCheck is set, the window closes without asking
     ''' the user to confirm.
     ''' </summary>
-    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim answer As Byte
         If AppFlags.CloseCheck = True Then
             LogoutCheck(Me)
