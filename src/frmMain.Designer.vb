@@ -166,7 +166,7 @@ Partial Class frmMain
         Me.RibbonControl1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ApplicationButton1, Me.RibbonTabItem1, Me.RibbonTabItem5, Me.RibbonTabItem2, Me.RibbonTabItem3, Me.RibbonTabItem4, Me.itemStyle, Me.swToolBar, Me.ButtonItem1})
         Me.RibbonControl1.Location = New System.Drawing.Point(0, 0)
         Me.RibbonControl1.Name = "RibbonControl1"
-        Me.RibbonControl1.Size = New System.Drawing.Size(1024, 150)
+        Me.RibbonControl1.Size = New System.Drawing.Size(1240, 150)
         Me.RibbonControl1.TabIndex = 0
         '
         'RibbonPanel1
@@ -182,7 +182,7 @@ Partial Class frmMain
         Me.RibbonBar5.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar5.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemUser, Me.itemUserData, Me.itemUserLog, Me.itemLogUser, Me.itemExit})
         Me.RibbonBar5.Name = "RibbonBar5"
-        Me.RibbonBar5.Width = 300
+        Me.RibbonBar5.Width = 350
         '
         'itemUser
         '
@@ -214,7 +214,7 @@ Partial Class frmMain
         Me.RibbonBar1.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemCustomer, Me.itemProduct, Me.itemSupplier, Me.itemEmployee, Me.itemBarcode, Me.itemCompany})
         Me.RibbonBar1.Name = "RibbonBar1"
-        Me.RibbonBar1.Width = 360
+        Me.RibbonBar1.Width = 420
         '
         'itemCustomer
         '
@@ -251,7 +251,7 @@ Partial Class frmMain
         Me.RibbonBar6.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar6.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemInvoice, Me.itemQuotation, Me.itemINV, Me.itemCash, Me.itemMetroUI, Me.itemReceivedMain})
         Me.RibbonBar6.Name = "RibbonBar6"
-        Me.RibbonBar6.Width = 360
+        Me.RibbonBar6.Width = 420
         '
         'itemInvoice
         '
@@ -294,7 +294,7 @@ Partial Class frmMain
         Me.RibbonBar2.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar2.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemBarcodeA5, Me.ButtonItem23})
         Me.RibbonBar2.Name = "RibbonBar2"
-        Me.RibbonBar2.Width = 120
+        Me.RibbonBar2.Width = 220
         '
         'itemBarcodeA5
         '
@@ -317,7 +317,7 @@ Partial Class frmMain
         Me.RibbonBar7.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar7.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemReport1, Me.itemReport2, Me.itemExportXLS})
         Me.RibbonBar7.Name = "RibbonBar7"
-        Me.RibbonBar7.Width = 180
+        Me.RibbonBar7.Width = 260
         '
         'itemReport1
         '
@@ -345,7 +345,7 @@ Partial Class frmMain
         Me.RibbonBar3.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar3.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemCompanySetup, Me.itemSetupPrint, Me.itemLocateDB, Me.itemBackup, Me.itemCompact})
         Me.RibbonBar3.Name = "RibbonBar3"
-        Me.RibbonBar3.Width = 300
+        Me.RibbonBar3.Width = 400
         '
         'itemCompanySetup
         '
@@ -383,7 +383,7 @@ Partial Class frmMain
         Me.RibbonBar4.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar4.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemAbout, Me.itemHelp, Me.itemRegister})
         Me.RibbonBar4.Name = "RibbonBar4"
-        Me.RibbonBar4.Width = 180
+        Me.RibbonBar4.Width = 220
         '
         'itemAbout
         '
@@ -582,9 +582,9 @@ Partial Class frmMain
         '
         Me.statusBar.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.statusBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.lblDeveloper, Me.lblHtml, Me.lblEmail, Me.lblLineID, Me.lblDB})
-        Me.statusBar.Location = New System.Drawing.Point(0, 672)
+        Me.statusBar.Location = New System.Drawing.Point(0, 692)
         Me.statusBar.Name = "statusBar"
-        Me.statusBar.Size = New System.Drawing.Size(1024, 28)
+        Me.statusBar.Size = New System.Drawing.Size(1240, 28)
         Me.statusBar.TabIndex = 1
         '
         'lblDeveloper
@@ -642,7 +642,7 @@ Partial Class frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1024, 700)
+        Me.ClientSize = New System.Drawing.Size(1240, 720)
         Me.Controls.Add(Me.statusBar)
         Me.Controls.Add(Me.RibbonControl1)
         Me.IsMdiContainer = True
