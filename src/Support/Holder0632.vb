@@ -1,10 +1,10 @@
 Namespace Global.Support
 Friend NotInheritable Class Holder0632
     ''' <summary>
-    ''' The text without leading and trailing spaces (Trim).
+    ''' The text in capitals (UCase); Nothing gives "".
     ''' </summary>
     Friend Shared Function Invoke(ByVal text As String) As String
-        Return Strings.Trim(text)
+        Return Strings.UCase(text)
     End Function
 End Class
 End Namespace
