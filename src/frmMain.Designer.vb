@@ -166,7 +166,7 @@ Partial Class frmMain
         Me.RibbonControl1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ApplicationButton1, Me.RibbonTabItem1, Me.RibbonTabItem5, Me.RibbonTabItem2, Me.RibbonTabItem3, Me.RibbonTabItem4, Me.itemStyle, Me.swToolBar, Me.ButtonItem1})
         Me.RibbonControl1.Location = New System.Drawing.Point(0, 0)
         Me.RibbonControl1.Name = "RibbonControl1"
-        Me.RibbonControl1.Size = New System.Drawing.Size(1240, 150)
+        Me.RibbonControl1.Size = New System.Drawing.Size(1100, 150)
         Me.RibbonControl1.TabIndex = 0
         '
         'RibbonPanel1
@@ -182,7 +182,7 @@ Partial Class frmMain
         Me.RibbonBar5.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar5.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemUser, Me.itemUserData, Me.itemUserLog, Me.itemLogUser, Me.itemExit})
         Me.RibbonBar5.Name = "RibbonBar5"
-        Me.RibbonBar5.Width = 350
+        Me.RibbonBar5.Width = 320
         '
         'itemUser
         '
@@ -251,7 +251,7 @@ Partial Class frmMain
         Me.RibbonBar6.Dock = System.Windows.Forms.DockStyle.Left
         Me.RibbonBar6.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemInvoice, Me.itemQuotation, Me.itemINV, Me.itemCash, Me.itemMetroUI, Me.itemReceivedMain})
         Me.RibbonBar6.Name = "RibbonBar6"
-        Me.RibbonBar6.Width = 420
+        Me.RibbonBar6.Width = 360
         '
         'itemInvoice
         '
@@ -584,7 +584,7 @@ Partial Class frmMain
         Me.statusBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.lblDeveloper, Me.lblHtml, Me.lblEmail, Me.lblLineID, Me.lblDB})
         Me.statusBar.Location = New System.Drawing.Point(0, 692)
         Me.statusBar.Name = "statusBar"
-        Me.statusBar.Size = New System.Drawing.Size(1240, 28)
+        Me.statusBar.Size = New System.Drawing.Size(1100, 28)
         Me.statusBar.TabIndex = 1
         '
         'lblDeveloper
@@ -642,7 +642,7 @@ Partial Class frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1240, 720)
+        Me.ClientSize = New System.Drawing.Size(1100, 720)
         Me.Controls.Add(Me.statusBar)
         Me.Controls.Add(Me.RibbonControl1)
         Me.IsMdiContainer = True
