@@ -12,5 +12,15 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Public Property ManagerStyle As eStyle = eStyle.Office2007Blue
+
+        ''' <summary>The same style as ManagerStyle, under the name some callers use.</summary>
+        Public Property Style As eStyle
+            Get
+                Return ManagerStyle
+            End Get
+            Set(value As eStyle)
+                ManagerStyle = value
+            End Set
+        End Property
     End Class
 End Namespace
