@@ -81,8 +81,7 @@ Namespace DataDynamics.ActiveReports.Document
             Dim index As Integer = 0
             Dim handler As PrintPageEventHandler =
                 Sub(sender As Object, e As PrintPageEventArgs)
-                    e.Graphics.PageUnit = GraphicsUnit.Inch
-                    _pages(index).Draw(e.Graphics)
+                    _pages(index).Draw(e.Graphics, 0, 0, e.Graphics.DpiX)
                     index += 1
                     e.HasMorePages = index < _pages.Count
                 End Sub
@@ -134,21 +133,38 @@ Namespace DataDynamics.ActiveReports.Document
         Public ReadOnly Property Height As Single
         Friend ReadOnly Property Number As Integer
 
-        ' Draws the page; the caller sets the Graphics to inches.
-        Friend Sub Draw(ByVal g As Graphics)
+        ' Draws the page with its top left corner at (x, y) pixels, scale pixels to the inch.
+        Friend Sub Draw(ByVal g As Graphics, ByVal x As Single, ByVal y As Single, ByVal scale As Single)
+            g.PageUnit = GraphicsUnit.Pixel
             g.SmoothingMode = SmoothingMode.AntiAlias
+            Dim map As New PageMap With {.X = x, .Y = y, .Scale = scale}
             For Each item As PageItem In Items
-                item.Draw(g)
+                item.Draw(g, map)
             Next
         End Sub
     End Class
 
-    Friend MustInherit Class PageItem
-        Friend MustOverride Sub Draw(ByVal g As Graphics)
+    ' Turns page inches into pixels of the surface drawn on.
+    Friend NotInheritable Class PageMap
+        Friend X As Single
+        Friend Y As Single
+        Friend Scale As Single
 
-        Friend Shared Function PenOf(ByVal color As Color, ByVal weight As Single, ByVal dash As DashStyle) As Pen
-            Return New Pen(color, Math.Max(weight, 0.5F) / 72.0F) With {.DashStyle = dash}
+        Friend Function Point(ByVal p As PointF) As PointF
+            Return New PointF(X + p.X * Scale, Y + p.Y * Scale)
         End Function
+
+        Friend Function Rect(ByVal r As RectangleF) As RectangleF
+            Return New RectangleF(X + r.X * Scale, Y + r.Y * Scale, r.Width * Scale, r.Height * Scale)
+        End Function
+
+        Friend Function PenOf(ByVal color As Color, ByVal weight As Single, ByVal dash As DashStyle) As Pen
+            Return New Pen(color, Math.Max(weight, 0.5F) / 72.0F * Scale) With {.DashStyle = dash}
+        End Function
+    End Class
+
+    Friend MustInherit Class PageItem
+        Friend MustOverride Sub Draw(ByVal g As Graphics, ByVal map As PageMap)
     End Class
 
     Friend Class TextItem
@@ -163,17 +179,18 @@ Namespace DataDynamics.ActiveReports.Document
         Friend VAlign As StringAlignment
         Friend Wrap As Boolean
 
-        Friend Overrides Sub Draw(ByVal g As Graphics)
+        Friend Overrides Sub Draw(ByVal g As Graphics, ByVal map As PageMap)
+            Dim r As RectangleF = map.Rect(Bounds)
             If Not BackColor.IsEmpty Then
                 Using b As New SolidBrush(BackColor)
-                    g.FillRectangle(b, Bounds)
+                    g.FillRectangle(b, r)
                 End Using
             End If
-            Using b As New SolidBrush(Color), f As New StringFormat()
+            Using b As New SolidBrush(Color), f As New StringFormat(), pixelFont As New Font(Font.FontFamily, Font.SizeInPoints / 72.0F * map.Scale, Font.Style, GraphicsUnit.Pixel)
                 f.Alignment = Align
                 f.LineAlignment = VAlign
                 If Not Wrap Then f.FormatFlags = StringFormatFlags.NoWrap
-                g.DrawString(Text, Font, b, Bounds, f)
+                g.DrawString(Text, pixelFont, b, r, f)
             End Using
         End Sub
     End Class
@@ -187,9 +204,9 @@ Namespace DataDynamics.ActiveReports.Document
         Friend Dash As DashStyle
         Friend Color As Color
 
-        Friend Overrides Sub Draw(ByVal g As Graphics)
-            Using p As Pen = PenOf(Color, Weight, Dash)
-                g.DrawLine(p, P1, P2)
+        Friend Overrides Sub Draw(ByVal g As Graphics, ByVal map As PageMap)
+            Using p As Pen = map.PenOf(Color, Weight, Dash)
+                g.DrawLine(p, map.Point(P1), map.Point(P2))
             End Using
         End Sub
     End Class
@@ -204,30 +221,26 @@ Namespace DataDynamics.ActiveReports.Document
         Friend LineColor As Color = Color.Empty
         Friend FillColor As Color = Color.Empty
 
-        Friend Function Path() As GraphicsPath
-            Dim p As New GraphicsPath()
-            Dim d As Single = Math.Min(Radius * 2, Math.Min(Bounds.Width, Bounds.Height))
-            If d <= 0 Then
-                p.AddRectangle(Bounds)
-            Else
-                p.AddArc(Bounds.X, Bounds.Y, d, d, 180, 90)
-                p.AddArc(Bounds.Right - d, Bounds.Y, d, d, 270, 90)
-                p.AddArc(Bounds.Right - d, Bounds.Bottom - d, d, d, 0, 90)
-                p.AddArc(Bounds.X, Bounds.Bottom - d, d, d, 90, 90)
-                p.CloseFigure()
-            End If
-            Return p
-        End Function
-
-        Friend Overrides Sub Draw(ByVal g As Graphics)
-            Using p As GraphicsPath = Path()
+        Friend Overrides Sub Draw(ByVal g As Graphics, ByVal map As PageMap)
+            Dim r As RectangleF = map.Rect(Bounds)
+            Using p As New GraphicsPath()
+                Dim d As Single = Math.Min(Radius * 2 * map.Scale, Math.Min(r.Width, r.Height))
+                If d <= 0 Then
+                    p.AddRectangle(r)
+                Else
+                    p.AddArc(r.X, r.Y, d, d, 180, 90)
+                    p.AddArc(r.Right - d, r.Y, d, d, 270, 90)
+                    p.AddArc(r.Right - d, r.Bottom - d, d, d, 0, 90)
+                    p.AddArc(r.X, r.Bottom - d, d, d, 90, 90)
+                    p.CloseFigure()
+                End If
                 If Not FillColor.IsEmpty Then
                     Using b As New SolidBrush(FillColor)
                         g.FillPath(b, p)
                     End Using
                 End If
                 If Not LineColor.IsEmpty Then
-                    Using pen As Pen = PenOf(LineColor, Weight, Dash)
+                    Using pen As Pen = map.PenOf(LineColor, Weight, Dash)
                         g.DrawPath(pen, p)
                     End Using
                 End If
@@ -242,7 +255,7 @@ Namespace DataDynamics.ActiveReports.Document
         Friend Bounds As RectangleF
         Friend Mode As SizeModes
 
-        ' Where the image lands inside Bounds for the size mode.
+        ' Where the image lands inside Bounds for the size mode, in inches.
         Friend Function Target() As RectangleF
             Dim w As Single = Image.Width / Math.Max(1.0F, Image.HorizontalResolution)
             Dim h As Single = Image.Height / Math.Max(1.0F, Image.VerticalResolution)
@@ -257,10 +270,10 @@ Namespace DataDynamics.ActiveReports.Document
             End Select
         End Function
 
-        Friend Overrides Sub Draw(ByVal g As Graphics)
+        Friend Overrides Sub Draw(ByVal g As Graphics, ByVal map As PageMap)
             Dim clip As Region = g.Clip
-            g.SetClip(Bounds)
-            g.DrawImage(Image, Target())
+            g.SetClip(map.Rect(Bounds))
+            g.DrawImage(Image, map.Rect(Target()))
             g.Clip = clip
         End Sub
     End Class

@@ -118,13 +118,8 @@ Namespace DataDynamics.ActiveReports.Viewer
                 e.Graphics.Clear(SystemColors.ControlDark)
                 Dim top As Single = Gap
                 For Each p As Page In Owner.Pages
-                    Dim state As Drawing2D.GraphicsState = e.Graphics.Save()
                     e.Graphics.FillRectangle(Brushes.White, Gap, top, p.Width * PixelsPerInch(), p.Height * PixelsPerInch())
-                    e.Graphics.PageUnit = GraphicsUnit.Inch
-                    e.Graphics.TranslateTransform(Gap / e.Graphics.DpiX, top / e.Graphics.DpiY)
-                    e.Graphics.ScaleTransform(Owner.ReportViewer.Zoom, Owner.ReportViewer.Zoom)
-                    p.Draw(e.Graphics)
-                    e.Graphics.Restore(state)
+                    p.Draw(e.Graphics, Gap, top, PixelsPerInch())
                     top += p.Height * PixelsPerInch() + Gap
                 Next
             End Sub
