@@ -86,14 +86,10 @@ Namespace DataDynamics.ActiveReports
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        Public Sub Run()
-            Run(False)
-        End Sub
-
         ' Engine order: ReportStart, DataInitialize, then per page PageStart and the page header;
         ' group headers once; per record FetchData (until EOF) and the detail's Format and
         ' BeforePrint; group footers; the page footer closes each page; ReportEnd last.
-        Public Sub Run(ByVal syncDocument As Boolean)
+        Public Sub Run()
             _document.Pages.Clear()
             RaiseEvent ReportStart(Me, EventArgs.Empty)
             RaiseEvent DataInitialize(Me, EventArgs.Empty)
@@ -134,13 +130,10 @@ Namespace DataDynamics.ActiveReports
         End Sub
 
         Private Shared Function RowsOf(ByVal source As Object) As IList
-            If source Is Nothing Then Return Nothing
             If TypeOf source Is DataTable Then Return CType(source, DataTable).DefaultView
-            If TypeOf source Is DataSet AndAlso CType(source, DataSet).Tables.Count > 0 Then Return CType(source, DataSet).Tables(0).DefaultView
             If TypeOf source Is IList Then Return CType(source, IList)
-            If TypeOf source Is IListSource Then Return CType(source, IListSource).GetList()
             If TypeOf source Is IEnumerable Then Return CType(source, IEnumerable).Cast(Of Object)().ToList()
-            Return New Object() {source}
+            Return Nothing
         End Function
 
         ' Places sections top to bottom on the current page and starts a new page when one does
@@ -224,28 +217,15 @@ Namespace DataDynamics.ActiveReports
                 d.OnBeforePrint()
                 Dim count As Integer = Math.Max(1, d.ColumnCount)
                 Dim width As Single = (_page.Width - Settings.Margins.Left - Settings.Margins.Right - d.ColumnSpacing * (count - 1)) / count
-                If count = 1 OrElse d.ColumnDirection = ColumnDirection.AcrossDown Then
-                    If _column = 0 AndAlso _y + d.Height > Bottom AndAlso _y > _bodyTop Then
-                        EndPage()
-                        NewPage()
-                    End If
-                    DrawControls(d, Settings.Margins.Left + _column * (width + d.ColumnSpacing), _y)
-                    _rowHeight = Math.Max(_rowHeight, d.Height)
-                    _column += 1
-                    If _column >= count Then EndColumns()
-                Else
-                    If _y + d.Height > Bottom AndAlso _y > _bodyTop Then
-                        _column += 1
-                        _y = _bodyTop
-                        If _column >= count Then
-                            _column = 0
-                            EndPage()
-                            NewPage()
-                        End If
-                    End If
-                    DrawControls(d, Settings.Margins.Left + _column * (width + d.ColumnSpacing), _y)
-                    _y += d.Height
+                ' Records fill the columns across, then move down a row.
+                If _column = 0 AndAlso _y + d.Height > Bottom AndAlso _y > _bodyTop Then
+                    EndPage()
+                    NewPage()
                 End If
+                DrawControls(d, Settings.Margins.Left + _column * (width + d.ColumnSpacing), _y)
+                _rowHeight = Math.Max(_rowHeight, d.Height)
+                _column += 1
+                If _column >= count Then EndColumns()
             End Sub
 
             Public Sub EndColumns()
@@ -261,7 +241,6 @@ Namespace DataDynamics.ActiveReports
             End Sub
 
             Private Sub DrawControls(ByVal s As Section, ByVal x As Single, ByVal y As Single)
-                If Not s.Visible Then Return
                 For Each c As ARControl In s.Controls
                     If Not c.Visible Then Continue For
                     If TypeOf c Is CrossSectionLine OrElse TypeOf c Is CrossSectionBox Then

@@ -11,9 +11,6 @@ Namespace DataDynamics.ActiveReports
     Public Enum LineStyle
         Solid
         Dash
-        Dot
-        DashDot
-        DashDotDot
         Transparent
     End Enum
 
@@ -29,7 +26,6 @@ Namespace DataDynamics.ActiveReports
     End Enum
 
     Public Enum SizeModes
-        Clip
         Stretch
         Zoom
     End Enum
@@ -44,8 +40,6 @@ Namespace DataDynamics.ActiveReports
     End Enum
 
     Public Enum BarCodeCaptionPosition
-        None
-        Above
         Below
     End Enum
 
@@ -84,17 +78,11 @@ Namespace DataDynamics.ActiveReports
         End Sub
 
         Friend Shared Function Dash(ByVal style As LineStyle) As DashStyle
-            Select Case style
-                Case LineStyle.Dash : Return DashStyle.Dash
-                Case LineStyle.Dot : Return DashStyle.Dot
-                Case LineStyle.DashDot : Return DashStyle.DashDot
-                Case LineStyle.DashDotDot : Return DashStyle.DashDotDot
-                Case Else : Return DashStyle.Solid
-            End Select
+            Return If(style = LineStyle.Dash, DashStyle.Dash, DashStyle.Solid)
         End Function
 
-        Friend Shared Function LineColorOf(ByVal style As LineStyle, ByVal color As Color) As Color
-            Return If(style = LineStyle.Transparent, Color.Empty, color)
+        Friend Shared Function LineColorOf(ByVal style As LineStyle) As Color
+            Return If(style = LineStyle.Transparent, Color.Empty, Color.Black)
         End Function
     End Class
 
@@ -147,8 +135,6 @@ Namespace DataDynamics.ActiveReports
         Inherits ARControl
 
         Public Property Checked As Boolean
-        Public Property Text As String = ""
-        Public Property Style As String = ""
 
         Friend Overrides Sub Draw(ByVal page As Page, ByVal x As Single, ByVal y As Single)
             Dim r As RectangleF = Bounds(x, y)
@@ -159,7 +145,6 @@ Namespace DataDynamics.ActiveReports
                 page.Items.Add(New LineItem With {.P1 = box.Location, .P2 = New PointF(box.Right, box.Bottom), .Color = Color.Black, .Weight = 0.75F})
                 page.Items.Add(New LineItem With {.P1 = New PointF(box.Right, box.Top), .P2 = New PointF(box.Left, box.Bottom), .Color = Color.Black, .Weight = 0.75F})
             End If
-            If Text <> "" Then page.Items.Add(TextStyle.Parse(Style, Nothing, VerticalTextAlignment.Middle).Item(Text, New RectangleF(r.X + size + 0.05F, r.Y, Math.Max(0, r.Width - size - 0.05F), r.Height), False))
         End Sub
     End Class
 
@@ -172,10 +157,9 @@ Namespace DataDynamics.ActiveReports
         Public Property Y2 As Single
         Public Property LineWeight As Single = 1
         Public Property LineStyle As LineStyle
-        Public Property LineColor As Color = Color.Black
 
         Friend Overrides Sub Draw(ByVal page As Page, ByVal x As Single, ByVal y As Single)
-            Dim c As Color = LineColorOf(LineStyle, LineColor)
+            Dim c As Color = LineColorOf(LineStyle)
             If c.IsEmpty Then Return
             page.Items.Add(New LineItem With {.P1 = New PointF(x + X1, y + Y1), .P2 = New PointF(x + X2, y + Y2), .Weight = LineWeight, .Dash = Dash(LineStyle), .Color = c})
         End Sub
@@ -188,11 +172,10 @@ Namespace DataDynamics.ActiveReports
         Public Property RoundingRadius As Single
         Public Property LineWeight As Single = 1
         Public Property LineStyle As LineStyle
-        Public Property LineColor As Color = Color.Black
         Public Property BackColor As Color = Color.Empty
 
         Friend Overrides Sub Draw(ByVal page As Page, ByVal x As Single, ByVal y As Single)
-            page.Items.Add(New BoxItem With {.Bounds = Bounds(x, y), .Radius = If(Style = ShapeType.RoundRect, RoundingRadius, 0), .Weight = LineWeight, .Dash = Dash(LineStyle), .LineColor = LineColorOf(LineStyle, LineColor), .FillColor = BackColor})
+            page.Items.Add(New BoxItem With {.Bounds = Bounds(x, y), .Radius = If(Style = ShapeType.RoundRect, RoundingRadius, 0), .Weight = LineWeight, .Dash = Dash(LineStyle), .LineColor = LineColorOf(LineStyle), .FillColor = BackColor})
         End Sub
     End Class
 
@@ -231,7 +214,7 @@ Namespace DataDynamics.ActiveReports
         End Sub
     End Class
 
-    ' Drawn as its text under simple bars taken from the text's character codes; no symbology.
+    ' Drawn as simple bars taken from the text's character codes, with the text below; no symbology.
     Public Class Barcode
         Inherits ARControl
 
@@ -244,8 +227,8 @@ Namespace DataDynamics.ActiveReports
             Dim r As RectangleF = Bounds(x, y)
             If Text = "" Then Return
             Dim f As Font = If(Font, New Font("Courier New", 8.0F))
-            Dim caption As Single = If(CaptionPosition = BarCodeCaptionPosition.None, 0, Math.Min(r.Height / 2, f.SizeInPoints / 72.0F * 1.2F))
-            Dim bars As RectangleF = If(CaptionPosition = BarCodeCaptionPosition.Above, New RectangleF(r.X, r.Y + caption, r.Width, r.Height - caption), New RectangleF(r.X, r.Y, r.Width, r.Height - caption))
+            Dim caption As Single = Math.Min(r.Height / 2, f.SizeInPoints / 72.0F * 1.2F)
+            Dim bars As New RectangleF(r.X, r.Y, r.Width, r.Height - caption)
             ' Each character gives eight bars, narrow for a 0 bit and wide for a 1 bit.
             Dim widths As New List(Of Integer)
             For Each ch As Char In Text
@@ -259,37 +242,23 @@ Namespace DataDynamics.ActiveReports
                 page.Items.Add(New BoxItem With {.Bounds = New RectangleF(pos, bars.Y, w * unit, bars.Height), .FillColor = Color.Black})
                 pos += w * unit * 2
             Next
-            If caption > 0 Then
-                Dim top As Single = If(CaptionPosition = BarCodeCaptionPosition.Above, r.Y, bars.Bottom)
-                page.Items.Add(New TextItem With {.Text = Text, .Bounds = New RectangleF(r.X, top, r.Width, caption), .Font = f, .Color = Color.Black, .Align = StringAlignment.Center})
-            End If
+            page.Items.Add(New TextItem With {.Text = Text, .Bounds = New RectangleF(r.X, bars.Bottom, r.Width, caption), .Font = f, .Color = Color.Black, .Align = StringAlignment.Center})
         End Sub
     End Class
 
     Public Class CrossSectionLine
         Inherits ARControl
 
-        Public Property LineWeight As Single = 1
-        Public Property LineStyle As LineStyle
-        Public Property LineColor As Color = Color.Black
-
         Friend Overrides Sub DrawSpan(ByVal page As Page, ByVal x As Single, ByVal y As Single, ByVal bottom As Single)
-            Dim c As Color = LineColorOf(LineStyle, LineColor)
-            If c.IsEmpty Then Return
-            page.Items.Add(New LineItem With {.P1 = New PointF(x + Left, y + Top), .P2 = New PointF(x + Left, bottom), .Weight = LineWeight, .Dash = Dash(LineStyle), .Color = c})
+            page.Items.Add(New LineItem With {.P1 = New PointF(x + Left, y + Top), .P2 = New PointF(x + Left, bottom), .Color = Color.Black})
         End Sub
     End Class
 
     Public Class CrossSectionBox
         Inherits ARControl
 
-        Public Property LineWeight As Single = 1
-        Public Property LineStyle As LineStyle
-        Public Property LineColor As Color = Color.Black
-        Public Property BackColor As Color = Color.Empty
-
         Friend Overrides Sub DrawSpan(ByVal page As Page, ByVal x As Single, ByVal y As Single, ByVal bottom As Single)
-            page.Items.Add(New BoxItem With {.Bounds = New RectangleF(x + Left, y + Top, Width, Math.Max(0, bottom - y - Top)), .Weight = LineWeight, .Dash = Dash(LineStyle), .LineColor = LineColorOf(LineStyle, LineColor), .FillColor = BackColor})
+            page.Items.Add(New BoxItem With {.Bounds = New RectangleF(x + Left, y + Top, Width, Math.Max(0, bottom - y - Top)), .LineColor = Color.Black})
         End Sub
     End Class
 

@@ -40,8 +40,6 @@ Namespace DataDynamics.ActiveReports.Document
     End Enum
 
     Public Enum Alignment
-        Near
-        Center
         Far
     End Enum
 
@@ -260,13 +258,11 @@ Namespace DataDynamics.ActiveReports.Document
             Dim w As Single = Image.Width / Math.Max(1.0F, Image.HorizontalResolution)
             Dim h As Single = Image.Height / Math.Max(1.0F, Image.VerticalResolution)
             Select Case Mode
-                Case SizeModes.Stretch
-                    Return Bounds
                 Case SizeModes.Zoom
                     Dim s As Single = Math.Min(Bounds.Width / w, Bounds.Height / h)
                     Return New RectangleF(Bounds.X + (Bounds.Width - w * s) / 2, Bounds.Y + (Bounds.Height - h * s) / 2, w * s, h * s)
                 Case Else
-                    Return New RectangleF(Bounds.X, Bounds.Y, w, h)
+                    Return Bounds
             End Select
         End Function
 

@@ -14,16 +14,12 @@ Namespace DataDynamics.ActiveReports.Export.Pdf
     Public Class PdfExport
 
         Public Sub Export(ByVal document As Global.DataDynamics.ActiveReports.Document.Document, ByVal filePath As String)
-            Export(document.Pages, filePath)
-        End Sub
-
-        Public Sub Export(ByVal pages As PagesCollection, ByVal filePath As String)
             FontFiles.Register()
             Using pdf As New PdfDocument()
                 ' Uncompressed, so the text drawn on the pages stays readable in the file.
                 pdf.Options.NoCompression = True
                 pdf.Options.CompressContentStreams = False
-                For Each page As Page In pages
+                For Each page As Page In document.Pages
                     Dim target As PdfPage = pdf.AddPage()
                     target.Width = XUnit.FromInch(page.Width)
                     target.Height = XUnit.FromInch(page.Height)

@@ -4,7 +4,6 @@
 Namespace DataDynamics.ActiveReports
 
     Public Enum ColumnDirection
-        DownAcross
         AcrossDown
     End Enum
 
@@ -18,7 +17,6 @@ Namespace DataDynamics.ActiveReports
 
         Public Property Name As String
         Public Property Height As Single
-        Public Property Visible As Boolean = True
 
         Public ReadOnly Property Controls As List(Of ARControl)
             Get
@@ -55,7 +53,7 @@ Namespace DataDynamics.ActiveReports
         Inherits Section
 
         Public Property ColumnCount As Integer = 1
-        Public Property ColumnDirection As ColumnDirection = ColumnDirection.DownAcross
+        Public Property ColumnDirection As ColumnDirection
         Public Property ColumnSpacing As Single
         Public Property KeepTogether As Boolean
     End Class
