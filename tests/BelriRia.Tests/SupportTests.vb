@@ -2,13 +2,14 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports Support
 
+' The program keeps its connection, flags and windows in shared fields, so no two tests may run at
+' once: one test's connection would replace another's mid-way.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' clsComboBoxData on a database file through DatabaseModule's connection, the table scripts the
-''' main window runs, and date rules of StringDateHelpers that need no hidden text. The connection
-''' is DatabaseModule's, shared by the whole program, so these tests run in the one collection that
-''' every test using it must join.
+''' main window runs, and date rules of StringDateHelpers that need no hidden text.
 ''' </summary>
-<Collection("DatabaseModule")>
 Public Class SupportTests
     Implements IDisposable
 
