@@ -1,0 +1,30 @@
+Namespace Global.Support
+Friend NotInheritable Class Holder045
+    ''' <summary>
+    ''' The text that the control shows (its Text).
+    ''' </summary>
+    Friend Shared Function Invoke(ByVal control As Control) As String
+        Return control.Text
+    End Function
+
+    Friend Shared Function Apply(ByVal control As Control) As String
+        Return Invoke(control)
+    End Function
+
+    Friend Shared Function Execute(ByVal control As Control) As String
+        Return Invoke(control)
+    End Function
+
+    Friend Shared Function GetValue(ByVal control As Control) As String
+        Return Invoke(control)
+    End Function
+
+    Friend Shared Function Run(ByVal control As Control) As String
+        Return Invoke(control)
+    End Function
+
+    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal control As Control) As String
+        Return Invoke(control)
+    End Function
+End Class
+End Namespace
