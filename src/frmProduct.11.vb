@@ -70,14 +70,14 @@ Partial Public Class frmProduct
     ''' <summary>
     ''' The product code and search box are not covered by SetControlsEnabled, so they are set here.
     ''' </summary>
-    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetControlsEnabled(ResourceReader.ReadInt32(91332) <> 0)
         txtProductCode.ReadOnly = ResourceReader.ReadInt32(91336) <> 0
         txtProductCode.TabStop = ResourceReader.ReadInt32(91340) <> 0
         txtSearch.ReadOnly = ResourceReader.ReadInt32(91344) <> 0
     End Sub
 
-    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim productId As Long
         Dim productName As String
         Dim answer As Byte
@@ -96,12 +96,12 @@ Partial Public Class frmProduct
             ' Both usage checks must pass before the user is asked to confirm. A count above the
             ' threshold, or any database error, ends the click with a message.
             Try
-                If _database.GetRecordCount(query) > ResourceReader.ReadInt32(91360) Then
+                If _database.CheckDuplicateID(query) > ResourceReader.ReadInt32(91360) Then
                     MessageBox.Show(StringTable2.GetString(73852) & productName & StringTable2.GetString(202273), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(91364), MessageBoxButtons), CType(ResourceReader.ReadInt32(91368), MessageBoxIcon))
                     Exit Sub
                 End If
                 query = StringTable2.GetString(202346) & CStr(productId) & StringTable2.GetString(189612)
-                If _database.GetRecordCount(query) > ResourceReader.ReadInt32(91372) Then
+                If _database.CheckDuplicateID(query) > ResourceReader.ReadInt32(91372) Then
                     MessageBox.Show(StringTable2.GetString(73852) & productName & StringTable2.GetString(202734), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(91376), MessageBoxButtons), CType(ResourceReader.ReadInt32(91380), MessageBoxIcon))
                     Exit Sub
                 End If
@@ -113,7 +113,7 @@ Partial Public Class frmProduct
             answer = CByte(MessageBox.Show(StringTable2.GetString(202809) & productName, StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(91392), MessageBoxButtons), CType(ResourceReader.ReadInt32(91396), MessageBoxIcon), CType(ResourceReader.ReadInt32(91400), MessageBoxDefaultButton)))
             If answer = ResourceReader.ReadInt32(91404) Then
                 query = StringTable2.GetString(202898) & CStr(productId)
-                If _database.ExecuteQuery(query) Then
+                If _database.DoSQL(query) Then
                     ReportContext.ActiveDocument.MessageForm.ShowDialog()
                     ' Lets pending window messages run once the dialog closes.
                     Application.DoEvents()
@@ -131,7 +131,7 @@ Partial Public Class frmProduct
     Private Sub HandleNoOpClick(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub HandleKeyPressFilter(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleKeyPressFilter(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtProductCode.KeyPress
         If txtProductCode.ReadOnly Then
             e.Handled = ResourceReader.ReadInt32(91420) <> 0
         Else
@@ -147,7 +147,7 @@ Partial Public Class frmProduct
         End If
     End Sub
 
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gvProduct.KeyDown
         ' The key is marked handled after the refresh so the editor does not act on it again.
         If CInt(e.KeyCode) = ResourceReader.ReadInt32(91436) Then
             Me.RefreshProductDetails(sender, e)

@@ -22,13 +22,13 @@ Partial Public Class frmProduct
             Dim strNewItem As String
             If _isEditing = True Then
                 cmbBrand.Text = String.Empty
-                _comboBoxData.FillCmbMaster(cmbBrand, DatabaseTableMaster.tbl_Products, strBrand, strProdID)
+                _comboBoxData.PopulateComboBox(cmbBrand, DatabaseTableMaster.tbl_Products, strBrand, strProdID)
                 ' Builds the entry for the edited product. For example, if strBrand is "Brand"
                 ' and _productId is 42, the entry is "Brand 42".
                 strNewItem = strBrand & " " & _productId
-                _comboBoxData.FillCmbMaster(cmbBrand, strNewItem, strBrand)
+                _comboBoxData.UpdateComboBox(cmbBrand, strNewItem, strBrand)
             Else
-                _comboBoxData.FillCmbMaster(cmbBrand, DatabaseTableMaster.tbl_Products, strBrand, strProdID)
+                _comboBoxData.PopulateComboBox(cmbBrand, DatabaseTableMaster.tbl_Products, strBrand, strProdID)
             End If
         End If
     End Sub
@@ -46,11 +46,11 @@ Partial Public Class frmProduct
             Dim strNewItem As String
             If _isEditing = True Then
                 cmbType.Text = String.Empty
-                _comboBoxData.FillCmbMaster(cmbType, DatabaseTableMaster.tbl_Products, strProduct, strProdID)
+                _comboBoxData.PopulateComboBox(cmbType, DatabaseTableMaster.tbl_Products, strProduct, strProdID)
                 strNewItem = strProduct & " " & _productId
-                _comboBoxData.FillCmbMaster(cmbType, strNewItem, strProduct)
+                _comboBoxData.UpdateComboBox(cmbType, strNewItem, strProduct)
             Else
-                _comboBoxData.FillCmbMaster(cmbType, DatabaseTableMaster.tbl_Products, strProduct, strProdID)
+                _comboBoxData.PopulateComboBox(cmbType, DatabaseTableMaster.tbl_Products, strProduct, strProdID)
             End If
         End If
     End Sub
@@ -68,7 +68,7 @@ Partial Public Class frmProduct
         End If
     End Sub
 
-    Private Sub HandleEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtItemCode.KeyDown, txtBarcode.KeyDown, txtProductName.KeyDown, txtSecondName.KeyDown, txtItemAlias.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
             SendKeys.Send("{TAB}")
@@ -82,7 +82,7 @@ Partial Public Class frmProduct
         End If
     End Sub
 
-    Private Sub ValidateNumericKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ValidateNumericKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPMPP.KeyPress
         Dim blnReject As Boolean
         Dim blnEnter As Boolean = Asc(e.KeyChar) = 13
 
@@ -117,7 +117,7 @@ Partial Public Class frmProduct
         End If
     End Sub
 
-    Private Sub ValidateDecimalKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ValidateDecimalKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPMGR.KeyPress
         Dim blnReject As Boolean
         Dim blnEnter As Boolean = Asc(e.KeyChar) = 13
 

@@ -56,7 +56,7 @@ Partial Public Class frmProduct
         End With
     End Sub
 
-    Private Sub BrowsePicture(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrowsePicture(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         Dim F As New OpenFileDialog
         Dim MyImg As System.Drawing.Image
         Dim ImgFile As FileInfo
@@ -70,7 +70,7 @@ Partial Public Class frmProduct
         If (F.ShowDialog = Support.ResourceReader.ReadInt32(91832)) Then
             _currentPicturePath = F.FileName
             If (If(Support.StringDateHelpers.IsValidImageFile(F.FileName), 1, 0) = Support.ResourceReader.ReadInt32(91836)) Then
-                MessageBox.Show(Support.StringTable2.GetString(63042), Support.StringTable2.GetString(3688), Support.ResourceReader.ReadInt32(91840), Support.ResourceReader.ReadInt32(91844))
+                MessageBox.Show(Support.StringTable2.GetString(63042), Support.StringTable2.GetString(3688), CType(Support.ResourceReader.ReadInt32(91840), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(91844), MessageBoxIcon))
                 ' A rejected pick falls back to the last accepted path, so the picture already
                 ' shown keeps its path.
                 _currentPicturePath = _pendingFilePath
@@ -80,7 +80,7 @@ Partial Public Class frmProduct
             ' is turned away without loading it.
             ImgFile = New FileInfo(_currentPicturePath)
             If (ImgFile.Length / Support.ResourceReader.ReadDouble(91848) > Support.ResourceReader.ReadDouble(91856)) Then
-                MessageBox.Show(Support.StringTable2.GetString(63159) & (ImgFile.Length / Support.ResourceReader.ReadDouble(91864) & Support.StringTable2.GetString(63210)) & Support.StringTable2.GetString(204750), Support.StringTable2.GetString(3923), Support.ResourceReader.ReadInt32(91872), Support.ResourceReader.ReadInt32(91876))
+                MessageBox.Show(Support.StringTable2.GetString(63159) & (ImgFile.Length / Support.ResourceReader.ReadDouble(91864) & Support.StringTable2.GetString(63210)) & Support.StringTable2.GetString(204750), Support.StringTable2.GetString(3923), CType(Support.ResourceReader.ReadInt32(91872), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(91876), MessageBoxIcon))
                 _currentPicturePath = _pendingFilePath
                 Exit Sub
             End If
@@ -96,7 +96,7 @@ Partial Public Class frmProduct
                 Arg(Support.ResourceReader.ReadInt32(91904)) = MyImg.Height & Support.StringTable2.GetString(63210)
                 Arg(Support.ResourceReader.ReadInt32(91908)) = Support.StringTable2.GetString(63497)
 
-                MessageBox.Show(String.Concat(Arg), Support.StringTable2.GetString(3923), Support.ResourceReader.ReadInt32(91912), Support.ResourceReader.ReadInt32(91916))
+                MessageBox.Show(String.Concat(Arg), Support.StringTable2.GetString(3923), CType(Support.ResourceReader.ReadInt32(91912), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(91916), MessageBoxIcon))
                 _currentPicturePath = _pendingFilePath
                 Exit Sub
             End If
@@ -108,7 +108,7 @@ Partial Public Class frmProduct
         End If
     End Sub
 
-    Private Sub ClearPicture(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearPicture(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteImg.Click
         ' In Visual Basic a Nothing string compares equal to "" and has length 0, so an unset path
         ' takes this do-nothing branch too.
         If _pendingFilePath = "" Or Len(_pendingFilePath) = Support.ResourceReader.ReadInt32(91928) Then

@@ -117,7 +117,7 @@ Partial Public Class frmProduct
                     CType(GrdTransaction.MainView, GridView).OptionsPrint.AutoWidth = False
                     ' The format follows the last three characters of the chosen name,
                     ' case-sensitively; "a.XLS" or any other extension goes to the xlsx branch.
-                    If Right(SaveFileDialog1.FileName, 3) = "xls" Then
+                    If Strings.Right(SaveFileDialog1.FileName, 3) = "xls" Then
                         Dim options = New DevExpress.XtraPrinting.XlsExportOptionsEx()
                         options.ExportType = DevExpress.Export.ExportType.WYSIWYG
 
@@ -189,7 +189,7 @@ Partial Public Class frmProduct
     Private Sub HandleNoOpEventOne(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub UpdateSelectionState(sender As Object, e As EventArgs)
+    Private Sub UpdateSelectionState(sender As Object, e As EventArgs) Handles ChkShowBarcode.CheckedChanged
         If GrdVwTransaction.RowCount = 0 Then
 
         Else
@@ -205,7 +205,7 @@ Partial Public Class frmProduct
     Private Sub HandleNoOpEventTwo(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub LoadSelectedItem(sender As Object, e As EventArgs)
+    Private Sub LoadSelectedItem(sender As Object, e As EventArgs) Handles GrdVwTransaction.DoubleClick
         ' With no rows in the focused view, the form stays open and nothing is handed back.
         If TryCast(GrdTransaction.FocusedView, GridView).RowCount = 0 Then
 
@@ -224,12 +224,12 @@ Partial Public Class frmProduct
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ClearForm(sender As Object, e As EventArgs)
+    Private Sub ClearForm(sender As Object, e As EventArgs) Handles bbtnNew.Click
         If AppFlags.IsQuietMode Then
             DatabaseModule.SqlText = "SELECT COUNT(*) FROM tblProduct"
             ' The check is "more than 50", so a count of 50 still lets one more product be
             ' started, allowing up to 51.
-            If _database.GetRecordCount(DatabaseModule.SqlText) > 50 Then
+            If _database.CheckDuplicateID(DatabaseModule.SqlText) > 50 Then
                 Dim result As DialogResult = MessageBox.Show("You have reached the maximum number of items allowed in this version.", "Limit Reached", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return
             End If

@@ -16,42 +16,42 @@ Partial Public Class frmProduct
     ''' Each function key reaches its field's handler only while that field is editable, and the
     ''' handler gets the original key arguments.
     ''' </summary>
-    Private Sub OnProductKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnProductKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.F2
                 If Not txtItemCode.ReadOnly Then
-                    txtItemCodeKeyDown(sender, e)
+                    HandleEnterKeyDown(sender, e)
                 End If
             Case Keys.F3
                 If Not txtBarCode.ReadOnly Then
-                    txtBarCodeKeyDown(sender, e)
+                    HandleEnterKeyDown(sender, e)
                 End If
             Case Keys.F5
                 If Not txtProductName.ReadOnly Then
-                    txtProductNameKeyDown(sender, e)
+                    HandleEnterKeyDown(sender, e)
                 End If
             Case Keys.F6
                 If Not txtSecondName.ReadOnly Then
-                    txtSecondNameKeydown(sender, e)
+                    HandleEnterKeyDown(sender, e)
                 End If
             Case Keys.F9
                 If Not txtItemAlias.ReadOnly Then
-                    txtItemAliasKeydown(sender, e)
+                    HandleEnterKeyDown(sender, e)
                 End If
             Case Keys.Delete
                 ' Delete acts only while CopyButton has focus, so pressing Delete inside a text
                 ' box edits its text instead of deleting the record.
                 If CopyButton.Focused Then
-                    btnDeleteClick(sender, e)
+                    HandleSaveClick(sender, e)
                 End If
             ' F10 has no read-only check and runs in any state.
             Case Keys.F10
-                Call PopulateItemImage()
+                Call BrowsePicture(sender, e)
 
         End Select
     End Sub
 
-    Private Sub OnProductFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnProductFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblProductCode.Font = New Font("Gandhi", 19, FontStyle.Bold, GraphicsUnit.Pixel, 0)
         ' A docked form skips placement, rights, setting defaults and category lists; only the
         ' code label font and label colours are applied.
@@ -74,7 +74,7 @@ Partial Public Class frmProduct
         End If
         ColorAllLabels(Me)
     End Sub
-    Private Sub OnProductFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub OnProductFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Global.Support.SlotHolder062.Attach(Me)
         Global.Support.XericHolder.Invoke(Me)
     End Sub

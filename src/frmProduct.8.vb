@@ -29,7 +29,7 @@ Partial Public Class frmProduct
             DatabaseModule.SqlText = StringTable2.GetString(199561) & CStr(_productId) & StringTable2.GetString(8925)
             ' The connection is opened only when needed and stays open after the load.
             If CInt(DatabaseModule.Connection.State) = ResourceReader.ReadInt32(90564) Then DatabaseModule.Connection.Open()
-            DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.SqlText, DatabaseModule.Connection)
+            DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(DatabaseModule.SqlText, DatabaseModule.Connection)
             dt = New DataTable()
             Dim filledRows As Integer = DatabaseModule.Adapter.Fill(dt)
             ' When the query returns no row, row is Nothing, so the id must exist in the table.
@@ -45,9 +45,9 @@ Partial Public Class frmProduct
             txtPurchasePrice.Text = "" & Format(CDbl(CStr(row(StringTable2.GetString(9027)))), StringTable2.GetString(10638))
             ' The list is filled before its value is set, so the stored value has an item to match
             ' when it is selected.
-            _comboBoxData.FillComboBox(cbOpration, StringTable2.GetString(123050), StringTable2.GetString(18453), StringTable2.GetString(123037))
+            _comboBoxData.PopulateComboBox(cbOpration, StringTable2.GetString(123050), StringTable2.GetString(18453), StringTable2.GetString(123037))
             cbOpration.SelectedValue = "" & CStr(row(StringTable2.GetString(18453)))
-            _comboBoxData.FillComboBox(cbSecondOpration, StringTable2.GetString(200395), StringTable2.GetString(183478), StringTable2.GetString(183451))
+            _comboBoxData.PopulateComboBox(cbSecondOpration, StringTable2.GetString(200395), StringTable2.GetString(183478), StringTable2.GetString(183451))
             cbSecondOpration.SelectedValue = "" & CStr(row(StringTable2.GetString(183478)))
             txtOpeningStock.Text = "" & Format(CDbl(CStr(row(StringTable2.GetString(18495)))), StringTable2.GetString(10638))
             Me.Text = CStr(row(StringTable2.GetString(199473)))
@@ -60,7 +60,7 @@ Partial Public Class frmProduct
         End If
     End Sub
 
-    Private Sub OnProductChanged(sender As Object, e As EventArgs)
+    Private Sub OnProductChanged(sender As Object, e As EventArgs) Handles gvProduct.Click
         If TryCast(gcProduct.MainView, GridView).RowCount = ResourceReader.ReadInt32(90580) Then
         Else
             gcProduct.Focus()

@@ -24,6 +24,15 @@ Namespace Global.Support
         ''' empty string.
         ''' </summary>
         Public Receipt As RecordStore.ReceiptRecord
+        ''' <summary>
+        ''' The session's user: Active is the id written into the records that the user creates or
+        ''' changes.
+        ''' </summary>
+        Public Flags As RecordStore.SessionFlags
+
+        Public Structure SessionFlags
+            Public Active As Integer
+        End Structure
 
         Public Structure ReceiptRecord
             Public Id As Integer

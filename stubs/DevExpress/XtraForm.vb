@@ -75,6 +75,16 @@ Namespace DevExpress.XtraEditors
             Properties = New RepositoryItemLookUpEdit(Me)
         End Sub
 
+        ''' <summary>The same setting as Properties.ReadOnly.</summary>
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return Properties.ReadOnly
+            End Get
+            Set(ByVal value As Boolean)
+                Properties.ReadOnly = value
+            End Set
+        End Property
+
         Public Property EditValue As Object
             Get
                 If SelectedIndex < 0 Then Return Nothing

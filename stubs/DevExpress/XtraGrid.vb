@@ -263,9 +263,11 @@ Namespace DevExpress.XtraGrid
             Return item
         End Function
 
-        Public Shadows Sub Add(ByVal item As GridGroupSummaryItem)
+        ''' <summary>Adds the item and gives its index.</summary>
+        Public Shadows Function Add(ByVal item As GridGroupSummaryItem) As Integer
             MyBase.Add(item)
-        End Sub
+            Return Count - 1
+        End Function
 
         Public ReadOnly Property Items(ByVal index As Integer) As GridGroupSummaryItem
             Get
