@@ -209,444 +209,444 @@ Partial Class frmProduct
         '
         Me.txtProductCode.Location = New System.Drawing.Point(8, 40)
         Me.txtProductCode.Name = "txtProductCode"
-        Me.txtProductCode.Size = New System.Drawing.Size(154, 22)
+        Me.txtProductCode.Size = New System.Drawing.Size(130, 22)
         Me.txtProductCode.TabIndex = 2
         '
         'txtProduct
         '
-        Me.txtProduct.Location = New System.Drawing.Point(170, 40)
+        Me.txtProduct.Location = New System.Drawing.Point(144, 40)
         Me.txtProduct.Name = "txtProduct"
-        Me.txtProduct.Size = New System.Drawing.Size(154, 22)
+        Me.txtProduct.Size = New System.Drawing.Size(130, 22)
         Me.txtProduct.TabIndex = 3
         '
         'txtProductName
         '
-        Me.txtProductName.Location = New System.Drawing.Point(332, 40)
+        Me.txtProductName.Location = New System.Drawing.Point(280, 40)
         Me.txtProductName.Name = "txtProductName"
-        Me.txtProductName.Size = New System.Drawing.Size(154, 22)
+        Me.txtProductName.Size = New System.Drawing.Size(130, 22)
         Me.txtProductName.TabIndex = 4
         '
         'txtShortName
         '
-        Me.txtShortName.Location = New System.Drawing.Point(494, 40)
+        Me.txtShortName.Location = New System.Drawing.Point(416, 40)
         Me.txtShortName.Name = "txtShortName"
-        Me.txtShortName.Size = New System.Drawing.Size(154, 22)
+        Me.txtShortName.Size = New System.Drawing.Size(130, 22)
         Me.txtShortName.TabIndex = 5
         '
         'txtCode
         '
-        Me.txtCode.Location = New System.Drawing.Point(656, 40)
+        Me.txtCode.Location = New System.Drawing.Point(552, 40)
         Me.txtCode.Name = "txtCode"
-        Me.txtCode.Size = New System.Drawing.Size(154, 22)
+        Me.txtCode.Size = New System.Drawing.Size(130, 22)
         Me.txtCode.TabIndex = 6
         '
         'txtName
         '
-        Me.txtName.Location = New System.Drawing.Point(818, 40)
+        Me.txtName.Location = New System.Drawing.Point(688, 40)
         Me.txtName.Name = "txtName"
-        Me.txtName.Size = New System.Drawing.Size(154, 22)
+        Me.txtName.Size = New System.Drawing.Size(130, 22)
         Me.txtName.TabIndex = 7
         '
         'txtItemCode
         '
-        Me.txtItemCode.Location = New System.Drawing.Point(8, 68)
+        Me.txtItemCode.Location = New System.Drawing.Point(8, 66)
         Me.txtItemCode.Name = "txtItemCode"
-        Me.txtItemCode.Size = New System.Drawing.Size(154, 22)
+        Me.txtItemCode.Size = New System.Drawing.Size(130, 22)
         Me.txtItemCode.TabIndex = 8
         '
         'txtBarcode
         '
-        Me.txtBarcode.Location = New System.Drawing.Point(170, 68)
+        Me.txtBarcode.Location = New System.Drawing.Point(144, 66)
         Me.txtBarcode.Name = "txtBarcode"
-        Me.txtBarcode.Size = New System.Drawing.Size(154, 22)
+        Me.txtBarcode.Size = New System.Drawing.Size(130, 22)
         Me.txtBarcode.TabIndex = 9
         '
         'TxtProductBarcode
         '
-        Me.TxtProductBarcode.Location = New System.Drawing.Point(332, 68)
+        Me.TxtProductBarcode.Location = New System.Drawing.Point(280, 66)
         Me.TxtProductBarcode.Name = "TxtProductBarcode"
-        Me.TxtProductBarcode.Size = New System.Drawing.Size(154, 22)
+        Me.TxtProductBarcode.Size = New System.Drawing.Size(130, 22)
         Me.TxtProductBarcode.TabIndex = 10
         '
         'txtItemAlias
         '
-        Me.txtItemAlias.Location = New System.Drawing.Point(494, 68)
+        Me.txtItemAlias.Location = New System.Drawing.Point(416, 66)
         Me.txtItemAlias.Name = "txtItemAlias"
-        Me.txtItemAlias.Size = New System.Drawing.Size(154, 22)
+        Me.txtItemAlias.Size = New System.Drawing.Size(130, 22)
         Me.txtItemAlias.TabIndex = 11
         '
         'txtSecondName
         '
-        Me.txtSecondName.Location = New System.Drawing.Point(656, 68)
+        Me.txtSecondName.Location = New System.Drawing.Point(552, 66)
         Me.txtSecondName.Name = "txtSecondName"
-        Me.txtSecondName.Size = New System.Drawing.Size(154, 22)
+        Me.txtSecondName.Size = New System.Drawing.Size(130, 22)
         Me.txtSecondName.TabIndex = 12
         '
         'txtHSNCode
         '
-        Me.txtHSNCode.Location = New System.Drawing.Point(818, 68)
+        Me.txtHSNCode.Location = New System.Drawing.Point(688, 66)
         Me.txtHSNCode.Name = "txtHSNCode"
-        Me.txtHSNCode.Size = New System.Drawing.Size(154, 22)
+        Me.txtHSNCode.Size = New System.Drawing.Size(130, 22)
         Me.txtHSNCode.TabIndex = 13
         '
         'txtUnit
         '
-        Me.txtUnit.Location = New System.Drawing.Point(8, 96)
+        Me.txtUnit.Location = New System.Drawing.Point(8, 92)
         Me.txtUnit.Name = "txtUnit"
-        Me.txtUnit.Size = New System.Drawing.Size(154, 22)
+        Me.txtUnit.Size = New System.Drawing.Size(130, 22)
         Me.txtUnit.TabIndex = 14
         '
         'txtPurchaseRate
         '
-        Me.txtPurchaseRate.Location = New System.Drawing.Point(170, 96)
+        Me.txtPurchaseRate.Location = New System.Drawing.Point(144, 92)
         Me.txtPurchaseRate.Name = "txtPurchaseRate"
-        Me.txtPurchaseRate.Size = New System.Drawing.Size(154, 22)
+        Me.txtPurchaseRate.Size = New System.Drawing.Size(130, 22)
         Me.txtPurchaseRate.TabIndex = 15
         '
         'txtSaleRate
         '
-        Me.txtSaleRate.Location = New System.Drawing.Point(332, 96)
+        Me.txtSaleRate.Location = New System.Drawing.Point(280, 92)
         Me.txtSaleRate.Name = "txtSaleRate"
-        Me.txtSaleRate.Size = New System.Drawing.Size(154, 22)
+        Me.txtSaleRate.Size = New System.Drawing.Size(130, 22)
         Me.txtSaleRate.TabIndex = 16
         '
         'txtPurchasePrice
         '
-        Me.txtPurchasePrice.Location = New System.Drawing.Point(494, 96)
+        Me.txtPurchasePrice.Location = New System.Drawing.Point(416, 92)
         Me.txtPurchasePrice.Name = "txtPurchasePrice"
-        Me.txtPurchasePrice.Size = New System.Drawing.Size(154, 22)
+        Me.txtPurchasePrice.Size = New System.Drawing.Size(130, 22)
         Me.txtPurchasePrice.TabIndex = 17
         '
         'txtSalesPrice
         '
-        Me.txtSalesPrice.Location = New System.Drawing.Point(656, 96)
+        Me.txtSalesPrice.Location = New System.Drawing.Point(552, 92)
         Me.txtSalesPrice.Name = "txtSalesPrice"
-        Me.txtSalesPrice.Size = New System.Drawing.Size(154, 22)
+        Me.txtSalesPrice.Size = New System.Drawing.Size(130, 22)
         Me.txtSalesPrice.TabIndex = 18
         '
         'txtMRP
         '
-        Me.txtMRP.Location = New System.Drawing.Point(818, 96)
+        Me.txtMRP.Location = New System.Drawing.Point(688, 92)
         Me.txtMRP.Name = "txtMRP"
-        Me.txtMRP.Size = New System.Drawing.Size(154, 22)
+        Me.txtMRP.Size = New System.Drawing.Size(130, 22)
         Me.txtMRP.TabIndex = 19
         '
         'txtPMPP
         '
-        Me.txtPMPP.Location = New System.Drawing.Point(8, 124)
+        Me.txtPMPP.Location = New System.Drawing.Point(8, 118)
         Me.txtPMPP.Name = "txtPMPP"
-        Me.txtPMPP.Size = New System.Drawing.Size(154, 22)
+        Me.txtPMPP.Size = New System.Drawing.Size(130, 22)
         Me.txtPMPP.TabIndex = 20
         '
         'txtPMGR
         '
-        Me.txtPMGR.Location = New System.Drawing.Point(170, 124)
+        Me.txtPMGR.Location = New System.Drawing.Point(144, 118)
         Me.txtPMGR.Name = "txtPMGR"
-        Me.txtPMGR.Size = New System.Drawing.Size(154, 22)
+        Me.txtPMGR.Size = New System.Drawing.Size(130, 22)
         Me.txtPMGR.TabIndex = 21
         '
         'txtMinStock
         '
-        Me.txtMinStock.Location = New System.Drawing.Point(332, 124)
+        Me.txtMinStock.Location = New System.Drawing.Point(280, 118)
         Me.txtMinStock.Name = "txtMinStock"
-        Me.txtMinStock.Size = New System.Drawing.Size(154, 22)
+        Me.txtMinStock.Size = New System.Drawing.Size(130, 22)
         Me.txtMinStock.TabIndex = 22
         '
         'txtOpeningStock
         '
-        Me.txtOpeningStock.Location = New System.Drawing.Point(494, 124)
+        Me.txtOpeningStock.Location = New System.Drawing.Point(416, 118)
         Me.txtOpeningStock.Name = "txtOpeningStock"
-        Me.txtOpeningStock.Size = New System.Drawing.Size(154, 22)
+        Me.txtOpeningStock.Size = New System.Drawing.Size(130, 22)
         Me.txtOpeningStock.TabIndex = 23
         '
         'txtDescription
         '
-        Me.txtDescription.Location = New System.Drawing.Point(656, 124)
+        Me.txtDescription.Location = New System.Drawing.Point(552, 118)
         Me.txtDescription.Name = "txtDescription"
-        Me.txtDescription.Size = New System.Drawing.Size(154, 22)
+        Me.txtDescription.Size = New System.Drawing.Size(130, 22)
         Me.txtDescription.TabIndex = 24
         '
         'txtSearch
         '
-        Me.txtSearch.Location = New System.Drawing.Point(818, 124)
+        Me.txtSearch.Location = New System.Drawing.Point(688, 118)
         Me.txtSearch.Name = "txtSearch"
-        Me.txtSearch.Size = New System.Drawing.Size(154, 22)
+        Me.txtSearch.Size = New System.Drawing.Size(130, 22)
         Me.txtSearch.TabIndex = 25
         '
         'cmbCategory
         '
-        Me.cmbCategory.Location = New System.Drawing.Point(8, 152)
+        Me.cmbCategory.Location = New System.Drawing.Point(8, 144)
         Me.cmbCategory.Name = "cmbCategory"
-        Me.cmbCategory.Size = New System.Drawing.Size(154, 22)
+        Me.cmbCategory.Size = New System.Drawing.Size(130, 22)
         Me.cmbCategory.TabIndex = 26
         '
         'cmbTax
         '
-        Me.cmbTax.Location = New System.Drawing.Point(170, 152)
+        Me.cmbTax.Location = New System.Drawing.Point(144, 144)
         Me.cmbTax.Name = "cmbTax"
-        Me.cmbTax.Size = New System.Drawing.Size(154, 22)
+        Me.cmbTax.Size = New System.Drawing.Size(130, 22)
         Me.cmbTax.TabIndex = 27
         '
         'cmbUnit
         '
-        Me.cmbUnit.Location = New System.Drawing.Point(332, 152)
+        Me.cmbUnit.Location = New System.Drawing.Point(280, 144)
         Me.cmbUnit.Name = "cmbUnit"
-        Me.cmbUnit.Size = New System.Drawing.Size(154, 22)
+        Me.cmbUnit.Size = New System.Drawing.Size(130, 22)
         Me.cmbUnit.TabIndex = 28
         '
         'cmbBrand
         '
-        Me.cmbBrand.Location = New System.Drawing.Point(494, 152)
+        Me.cmbBrand.Location = New System.Drawing.Point(416, 144)
         Me.cmbBrand.Name = "cmbBrand"
-        Me.cmbBrand.Size = New System.Drawing.Size(154, 22)
+        Me.cmbBrand.Size = New System.Drawing.Size(130, 22)
         Me.cmbBrand.TabIndex = 29
         '
         'cmbType
         '
-        Me.cmbType.Location = New System.Drawing.Point(656, 152)
+        Me.cmbType.Location = New System.Drawing.Point(552, 144)
         Me.cmbType.Name = "cmbType"
-        Me.cmbType.Size = New System.Drawing.Size(154, 22)
+        Me.cmbType.Size = New System.Drawing.Size(130, 22)
         Me.cmbType.TabIndex = 30
         '
         'cmbvansales
         '
-        Me.cmbvansales.Location = New System.Drawing.Point(818, 152)
+        Me.cmbvansales.Location = New System.Drawing.Point(688, 144)
         Me.cmbvansales.Name = "cmbvansales"
-        Me.cmbvansales.Size = New System.Drawing.Size(154, 22)
+        Me.cmbvansales.Size = New System.Drawing.Size(130, 22)
         Me.cmbvansales.TabIndex = 31
         '
         'cbProductAlpha
         '
-        Me.cbProductAlpha.Location = New System.Drawing.Point(8, 180)
+        Me.cbProductAlpha.Location = New System.Drawing.Point(8, 170)
         Me.cbProductAlpha.Name = "cbProductAlpha"
-        Me.cbProductAlpha.Size = New System.Drawing.Size(154, 22)
+        Me.cbProductAlpha.Size = New System.Drawing.Size(130, 22)
         Me.cbProductAlpha.TabIndex = 32
         '
         'cbOpration
         '
-        Me.cbOpration.Location = New System.Drawing.Point(170, 180)
+        Me.cbOpration.Location = New System.Drawing.Point(144, 170)
         Me.cbOpration.Name = "cbOpration"
-        Me.cbOpration.Size = New System.Drawing.Size(154, 22)
+        Me.cbOpration.Size = New System.Drawing.Size(130, 22)
         Me.cbOpration.TabIndex = 33
         '
         'cbSecondOpration
         '
-        Me.cbSecondOpration.Location = New System.Drawing.Point(332, 180)
+        Me.cbSecondOpration.Location = New System.Drawing.Point(280, 170)
         Me.cbSecondOpration.Name = "cbSecondOpration"
-        Me.cbSecondOpration.Size = New System.Drawing.Size(154, 22)
+        Me.cbSecondOpration.Size = New System.Drawing.Size(130, 22)
         Me.cbSecondOpration.TabIndex = 34
         '
         'chkNewProduct
         '
-        Me.chkNewProduct.Location = New System.Drawing.Point(8, 212)
+        Me.chkNewProduct.Location = New System.Drawing.Point(8, 200)
         Me.chkNewProduct.Name = "chkNewProduct"
-        Me.chkNewProduct.Size = New System.Drawing.Size(134, 22)
+        Me.chkNewProduct.Size = New System.Drawing.Size(114, 22)
         Me.chkNewProduct.TabIndex = 35
         Me.chkNewProduct.Text = "New Product"
         '
         'ChkShortage
         '
-        Me.ChkShortage.Location = New System.Drawing.Point(146, 212)
+        Me.ChkShortage.Location = New System.Drawing.Point(126, 200)
         Me.ChkShortage.Name = "ChkShortage"
-        Me.ChkShortage.Size = New System.Drawing.Size(134, 22)
+        Me.ChkShortage.Size = New System.Drawing.Size(114, 22)
         Me.ChkShortage.TabIndex = 36
         Me.ChkShortage.Text = "Shortage Alert"
         '
         'ChkLooseQty
         '
-        Me.ChkLooseQty.Location = New System.Drawing.Point(284, 212)
+        Me.ChkLooseQty.Location = New System.Drawing.Point(244, 200)
         Me.ChkLooseQty.Name = "ChkLooseQty"
-        Me.ChkLooseQty.Size = New System.Drawing.Size(134, 22)
+        Me.ChkLooseQty.Size = New System.Drawing.Size(114, 22)
         Me.ChkLooseQty.TabIndex = 37
         Me.ChkLooseQty.Text = "Loose Qty"
         '
         'ChkSerialNo
         '
-        Me.ChkSerialNo.Location = New System.Drawing.Point(422, 212)
+        Me.ChkSerialNo.Location = New System.Drawing.Point(362, 200)
         Me.ChkSerialNo.Name = "ChkSerialNo"
-        Me.ChkSerialNo.Size = New System.Drawing.Size(134, 22)
+        Me.ChkSerialNo.Size = New System.Drawing.Size(114, 22)
         Me.ChkSerialNo.TabIndex = 38
         Me.ChkSerialNo.Text = "Serial No"
         '
         'ChkNonSaleable
         '
-        Me.ChkNonSaleable.Location = New System.Drawing.Point(560, 212)
+        Me.ChkNonSaleable.Location = New System.Drawing.Point(480, 200)
         Me.ChkNonSaleable.Name = "ChkNonSaleable"
-        Me.ChkNonSaleable.Size = New System.Drawing.Size(134, 22)
+        Me.ChkNonSaleable.Size = New System.Drawing.Size(114, 22)
         Me.ChkNonSaleable.TabIndex = 39
         Me.ChkNonSaleable.Text = "Non Saleable"
         '
         'ChkQtyAddition
         '
-        Me.ChkQtyAddition.Location = New System.Drawing.Point(698, 212)
+        Me.ChkQtyAddition.Location = New System.Drawing.Point(598, 200)
         Me.ChkQtyAddition.Name = "ChkQtyAddition"
-        Me.ChkQtyAddition.Size = New System.Drawing.Size(134, 22)
+        Me.ChkQtyAddition.Size = New System.Drawing.Size(114, 22)
         Me.ChkQtyAddition.TabIndex = 40
         Me.ChkQtyAddition.Text = "Qty Addition"
         '
         'chkExpenseItem
         '
-        Me.chkExpenseItem.Location = New System.Drawing.Point(836, 212)
+        Me.chkExpenseItem.Location = New System.Drawing.Point(716, 200)
         Me.chkExpenseItem.Name = "chkExpenseItem"
-        Me.chkExpenseItem.Size = New System.Drawing.Size(134, 22)
+        Me.chkExpenseItem.Size = New System.Drawing.Size(114, 22)
         Me.chkExpenseItem.TabIndex = 41
         Me.chkExpenseItem.Text = "Expense Item"
         '
         'ShowPictureCheckBox
         '
-        Me.ShowPictureCheckBox.Location = New System.Drawing.Point(8, 236)
+        Me.ShowPictureCheckBox.Location = New System.Drawing.Point(8, 224)
         Me.ShowPictureCheckBox.Name = "ShowPictureCheckBox"
-        Me.ShowPictureCheckBox.Size = New System.Drawing.Size(134, 22)
+        Me.ShowPictureCheckBox.Size = New System.Drawing.Size(114, 22)
         Me.ShowPictureCheckBox.TabIndex = 42
         Me.ShowPictureCheckBox.Text = "Show Picture"
         '
         'ChkShowBarcode
         '
-        Me.ChkShowBarcode.Location = New System.Drawing.Point(146, 236)
+        Me.ChkShowBarcode.Location = New System.Drawing.Point(126, 224)
         Me.ChkShowBarcode.Name = "ChkShowBarcode"
-        Me.ChkShowBarcode.Size = New System.Drawing.Size(134, 22)
+        Me.ChkShowBarcode.Size = New System.Drawing.Size(114, 22)
         Me.ChkShowBarcode.TabIndex = 43
         Me.ChkShowBarcode.Text = "Show Barcode"
         '
         'Chk_Frame
         '
-        Me.Chk_Frame.Location = New System.Drawing.Point(284, 236)
+        Me.Chk_Frame.Location = New System.Drawing.Point(244, 224)
         Me.Chk_Frame.Name = "Chk_Frame"
-        Me.Chk_Frame.Size = New System.Drawing.Size(134, 22)
+        Me.Chk_Frame.Size = New System.Drawing.Size(114, 22)
         Me.Chk_Frame.TabIndex = 44
         Me.Chk_Frame.Text = "Show ID"
         '
         'ceShowInPortal
         '
-        Me.ceShowInPortal.Location = New System.Drawing.Point(422, 236)
+        Me.ceShowInPortal.Location = New System.Drawing.Point(362, 224)
         Me.ceShowInPortal.Name = "ceShowInPortal"
-        Me.ceShowInPortal.Size = New System.Drawing.Size(134, 22)
+        Me.ceShowInPortal.Size = New System.Drawing.Size(114, 22)
         Me.ceShowInPortal.TabIndex = 45
         Me.ceShowInPortal.Text = "Show In Portal"
         '
         'ceMakeAvailableOnCredit
         '
-        Me.ceMakeAvailableOnCredit.Location = New System.Drawing.Point(560, 236)
+        Me.ceMakeAvailableOnCredit.Location = New System.Drawing.Point(480, 224)
         Me.ceMakeAvailableOnCredit.Name = "ceMakeAvailableOnCredit"
-        Me.ceMakeAvailableOnCredit.Size = New System.Drawing.Size(134, 22)
+        Me.ceMakeAvailableOnCredit.Size = New System.Drawing.Size(114, 22)
         Me.ceMakeAvailableOnCredit.TabIndex = 46
         Me.ceMakeAvailableOnCredit.Text = "Available On Credit"
         '
         'ceMakeAvailableOnCash
         '
-        Me.ceMakeAvailableOnCash.Location = New System.Drawing.Point(698, 236)
+        Me.ceMakeAvailableOnCash.Location = New System.Drawing.Point(598, 224)
         Me.ceMakeAvailableOnCash.Name = "ceMakeAvailableOnCash"
-        Me.ceMakeAvailableOnCash.Size = New System.Drawing.Size(134, 22)
+        Me.ceMakeAvailableOnCash.Size = New System.Drawing.Size(114, 22)
         Me.ceMakeAvailableOnCash.TabIndex = 47
         Me.ceMakeAvailableOnCash.Text = "Available On Cash"
         '
         'ceEnableScriptMode
         '
-        Me.ceEnableScriptMode.Location = New System.Drawing.Point(836, 236)
+        Me.ceEnableScriptMode.Location = New System.Drawing.Point(716, 224)
         Me.ceEnableScriptMode.Name = "ceEnableScriptMode"
-        Me.ceEnableScriptMode.Size = New System.Drawing.Size(134, 22)
+        Me.ceEnableScriptMode.Size = New System.Drawing.Size(114, 22)
         Me.ceEnableScriptMode.TabIndex = 48
         Me.ceEnableScriptMode.Text = "Script Mode"
         '
         'bbtnNew
         '
-        Me.bbtnNew.Location = New System.Drawing.Point(8, 264)
+        Me.bbtnNew.Location = New System.Drawing.Point(8, 252)
         Me.bbtnNew.Name = "bbtnNew"
-        Me.bbtnNew.Size = New System.Drawing.Size(76, 26)
+        Me.bbtnNew.Size = New System.Drawing.Size(66, 26)
         Me.bbtnNew.TabIndex = 49
         Me.bbtnNew.Text = "New"
         '
         'btnSave
         '
-        Me.btnSave.Location = New System.Drawing.Point(88, 264)
+        Me.btnSave.Location = New System.Drawing.Point(77, 252)
         Me.btnSave.Name = "btnSave"
-        Me.btnSave.Size = New System.Drawing.Size(76, 26)
+        Me.btnSave.Size = New System.Drawing.Size(66, 26)
         Me.btnSave.TabIndex = 50
         Me.btnSave.Text = "Save"
         '
         'btnEdit
         '
-        Me.btnEdit.Location = New System.Drawing.Point(168, 264)
+        Me.btnEdit.Location = New System.Drawing.Point(146, 252)
         Me.btnEdit.Name = "btnEdit"
-        Me.btnEdit.Size = New System.Drawing.Size(76, 26)
+        Me.btnEdit.Size = New System.Drawing.Size(66, 26)
         Me.btnEdit.TabIndex = 51
         Me.btnEdit.Text = "Edit"
         '
         'btnDelete
         '
-        Me.btnDelete.Location = New System.Drawing.Point(248, 264)
+        Me.btnDelete.Location = New System.Drawing.Point(215, 252)
         Me.btnDelete.Name = "btnDelete"
-        Me.btnDelete.Size = New System.Drawing.Size(76, 26)
+        Me.btnDelete.Size = New System.Drawing.Size(66, 26)
         Me.btnDelete.TabIndex = 52
         Me.btnDelete.Text = "Delete"
         '
         'btnSaveNew
         '
-        Me.btnSaveNew.Location = New System.Drawing.Point(328, 264)
+        Me.btnSaveNew.Location = New System.Drawing.Point(284, 252)
         Me.btnSaveNew.Name = "btnSaveNew"
-        Me.btnSaveNew.Size = New System.Drawing.Size(76, 26)
+        Me.btnSaveNew.Size = New System.Drawing.Size(66, 26)
         Me.btnSaveNew.TabIndex = 53
         Me.btnSaveNew.Text = "Save && New"
         '
         'cmdSave
         '
-        Me.cmdSave.Location = New System.Drawing.Point(408, 264)
+        Me.cmdSave.Location = New System.Drawing.Point(353, 252)
         Me.cmdSave.Name = "cmdSave"
-        Me.cmdSave.Size = New System.Drawing.Size(76, 26)
+        Me.cmdSave.Size = New System.Drawing.Size(66, 26)
         Me.cmdSave.TabIndex = 54
         Me.cmdSave.Text = "Save List"
         '
         'cmdCancel
         '
-        Me.cmdCancel.Location = New System.Drawing.Point(488, 264)
+        Me.cmdCancel.Location = New System.Drawing.Point(422, 252)
         Me.cmdCancel.Name = "cmdCancel"
-        Me.cmdCancel.Size = New System.Drawing.Size(76, 26)
+        Me.cmdCancel.Size = New System.Drawing.Size(66, 26)
         Me.cmdCancel.TabIndex = 55
         Me.cmdCancel.Text = "Cancel"
         '
         'bbtnCategory
         '
-        Me.bbtnCategory.Location = New System.Drawing.Point(568, 264)
+        Me.bbtnCategory.Location = New System.Drawing.Point(491, 252)
         Me.bbtnCategory.Name = "bbtnCategory"
-        Me.bbtnCategory.Size = New System.Drawing.Size(76, 26)
+        Me.bbtnCategory.Size = New System.Drawing.Size(66, 26)
         Me.bbtnCategory.TabIndex = 56
         Me.bbtnCategory.Text = "Export"
         '
         'bbtnDelete
         '
-        Me.bbtnDelete.Location = New System.Drawing.Point(648, 264)
+        Me.bbtnDelete.Location = New System.Drawing.Point(560, 252)
         Me.bbtnDelete.Name = "bbtnDelete"
-        Me.bbtnDelete.Size = New System.Drawing.Size(76, 26)
+        Me.bbtnDelete.Size = New System.Drawing.Size(66, 26)
         Me.bbtnDelete.TabIndex = 57
         Me.bbtnDelete.Text = "Delete"
         '
         'btnBrowse
         '
-        Me.btnBrowse.Location = New System.Drawing.Point(728, 264)
+        Me.btnBrowse.Location = New System.Drawing.Point(629, 252)
         Me.btnBrowse.Name = "btnBrowse"
-        Me.btnBrowse.Size = New System.Drawing.Size(76, 26)
+        Me.btnBrowse.Size = New System.Drawing.Size(66, 26)
         Me.btnBrowse.TabIndex = 58
         Me.btnBrowse.Text = "Browse..."
         '
         'btnDeleteImg
         '
-        Me.btnDeleteImg.Location = New System.Drawing.Point(808, 264)
+        Me.btnDeleteImg.Location = New System.Drawing.Point(698, 252)
         Me.btnDeleteImg.Name = "btnDeleteImg"
-        Me.btnDeleteImg.Size = New System.Drawing.Size(76, 26)
+        Me.btnDeleteImg.Size = New System.Drawing.Size(66, 26)
         Me.btnDeleteImg.TabIndex = 59
         Me.btnDeleteImg.Text = "Clear Picture"
         '
         'CopyButton
         '
-        Me.CopyButton.Location = New System.Drawing.Point(888, 264)
+        Me.CopyButton.Location = New System.Drawing.Point(767, 252)
         Me.CopyButton.Name = "CopyButton"
-        Me.CopyButton.Size = New System.Drawing.Size(76, 26)
+        Me.CopyButton.Size = New System.Drawing.Size(66, 26)
         Me.CopyButton.TabIndex = 60
         Me.CopyButton.Text = "Copy"
         '
         'gcArea
         '
-        Me.gcArea.Location = New System.Drawing.Point(8, 296)
+        Me.gcArea.Location = New System.Drawing.Point(8, 284)
         Me.gcArea.Name = "gcArea"
         Me.gcArea.Size = New System.Drawing.Size(112, 40)
         Me.gcArea.TabIndex = 61
@@ -654,7 +654,7 @@ Partial Class frmProduct
         '
         'gcCustomField
         '
-        Me.gcCustomField.Location = New System.Drawing.Point(128, 296)
+        Me.gcCustomField.Location = New System.Drawing.Point(128, 284)
         Me.gcCustomField.Name = "gcCustomField"
         Me.gcCustomField.Size = New System.Drawing.Size(112, 40)
         Me.gcCustomField.TabIndex = 62
@@ -662,7 +662,7 @@ Partial Class frmProduct
         '
         'gcDimension
         '
-        Me.gcDimension.Location = New System.Drawing.Point(248, 296)
+        Me.gcDimension.Location = New System.Drawing.Point(248, 284)
         Me.gcDimension.Name = "gcDimension"
         Me.gcDimension.Size = New System.Drawing.Size(112, 40)
         Me.gcDimension.TabIndex = 63
@@ -670,57 +670,57 @@ Partial Class frmProduct
         '
         'lblProductImage
         '
-        Me.lblProductImage.Location = New System.Drawing.Point(370, 296)
+        Me.lblProductImage.Location = New System.Drawing.Point(370, 284)
         Me.lblProductImage.Name = "lblProductImage"
         Me.lblProductImage.Size = New System.Drawing.Size(160, 20)
         Me.lblProductImage.TabIndex = 64
         '
         'Label161
         '
-        Me.Label161.Location = New System.Drawing.Point(370, 316)
+        Me.Label161.Location = New System.Drawing.Point(370, 304)
         Me.Label161.Name = "Label161"
         Me.Label161.Size = New System.Drawing.Size(160, 20)
         Me.Label161.TabIndex = 65
         '
         'lblRecordCount
         '
-        Me.lblRecordCount.Location = New System.Drawing.Point(540, 296)
+        Me.lblRecordCount.Location = New System.Drawing.Point(540, 284)
         Me.lblRecordCount.Name = "lblRecordCount"
         Me.lblRecordCount.Size = New System.Drawing.Size(200, 20)
         Me.lblRecordCount.TabIndex = 66
         '
         'picProduct
         '
-        Me.picProduct.Location = New System.Drawing.Point(990, 40)
+        Me.picProduct.Location = New System.Drawing.Point(830, 40)
         Me.picProduct.Name = "picProduct"
-        Me.picProduct.Size = New System.Drawing.Size(100, 100)
+        Me.picProduct.Size = New System.Drawing.Size(90, 48)
         Me.picProduct.TabIndex = 67
         Me.picProduct.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.picProduct.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
         'pic
         '
-        Me.pic.Location = New System.Drawing.Point(990, 146)
+        Me.pic.Location = New System.Drawing.Point(830, 92)
         Me.pic.Name = "pic"
-        Me.pic.Size = New System.Drawing.Size(100, 100)
+        Me.pic.Size = New System.Drawing.Size(90, 48)
         Me.pic.TabIndex = 68
         Me.pic.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
         'ProductPicture
         '
-        Me.ProductPicture.Location = New System.Drawing.Point(990, 252)
+        Me.ProductPicture.Location = New System.Drawing.Point(830, 144)
         Me.ProductPicture.Name = "ProductPicture"
-        Me.ProductPicture.Size = New System.Drawing.Size(100, 100)
+        Me.ProductPicture.Size = New System.Drawing.Size(90, 48)
         Me.ProductPicture.TabIndex = 69
         Me.ProductPicture.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ProductPicture.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         '
         'grdProduct
         '
-        Me.grdProduct.Location = New System.Drawing.Point(8, 342)
+        Me.grdProduct.Location = New System.Drawing.Point(8, 330)
         Me.grdProduct.Name = "grdProduct"
-        Me.grdProduct.Size = New System.Drawing.Size(537, 144)
+        Me.grdProduct.Size = New System.Drawing.Size(300, 110)
         Me.grdProduct.TabIndex = 70
         Me.grdProduct.MainView = Me.grdProductView
         '
@@ -731,9 +731,9 @@ Partial Class frmProduct
         '
         'gcProduct
         '
-        Me.gcProduct.Location = New System.Drawing.Point(553, 342)
+        Me.gcProduct.Location = New System.Drawing.Point(314, 330)
         Me.gcProduct.Name = "gcProduct"
-        Me.gcProduct.Size = New System.Drawing.Size(537, 144)
+        Me.gcProduct.Size = New System.Drawing.Size(300, 110)
         Me.gcProduct.TabIndex = 71
         Me.gcProduct.MainView = Me.gvProduct
         '
@@ -744,9 +744,9 @@ Partial Class frmProduct
         '
         'GrdTransaction
         '
-        Me.GrdTransaction.Location = New System.Drawing.Point(8, 492)
+        Me.GrdTransaction.Location = New System.Drawing.Point(620, 330)
         Me.GrdTransaction.Name = "GrdTransaction"
-        Me.GrdTransaction.Size = New System.Drawing.Size(537, 144)
+        Me.GrdTransaction.Size = New System.Drawing.Size(300, 110)
         Me.GrdTransaction.TabIndex = 72
         Me.GrdTransaction.MainView = Me.GrdVwTransaction
         '
@@ -757,9 +757,9 @@ Partial Class frmProduct
         '
         'GridControl2
         '
-        Me.GridControl2.Location = New System.Drawing.Point(553, 492)
+        Me.GridControl2.Location = New System.Drawing.Point(8, 446)
         Me.GridControl2.Name = "GridControl2"
-        Me.GridControl2.Size = New System.Drawing.Size(537, 144)
+        Me.GridControl2.Size = New System.Drawing.Size(300, 110)
         Me.GridControl2.TabIndex = 73
         Me.GridControl2.MainView = Me.GridView2
         '
@@ -770,9 +770,9 @@ Partial Class frmProduct
         '
         'grdProductList
         '
-        Me.grdProductList.Location = New System.Drawing.Point(8, 642)
+        Me.grdProductList.Location = New System.Drawing.Point(314, 446)
         Me.grdProductList.Name = "grdProductList"
-        Me.grdProductList.Size = New System.Drawing.Size(537, 144)
+        Me.grdProductList.Size = New System.Drawing.Size(300, 110)
         Me.grdProductList.TabIndex = 74
         Me.grdProductList.MainView = Me.gvProductList
         '
@@ -783,9 +783,9 @@ Partial Class frmProduct
         '
         'grdSearch
         '
-        Me.grdSearch.Location = New System.Drawing.Point(553, 642)
+        Me.grdSearch.Location = New System.Drawing.Point(620, 446)
         Me.grdSearch.Name = "grdSearch"
-        Me.grdSearch.Size = New System.Drawing.Size(537, 144)
+        Me.grdSearch.Size = New System.Drawing.Size(300, 110)
         Me.grdSearch.TabIndex = 75
         Me.grdSearch.MainView = Me.BarcodeProduct
         '
@@ -796,9 +796,9 @@ Partial Class frmProduct
         '
         'dgvData
         '
-        Me.dgvData.Location = New System.Drawing.Point(8, 792)
+        Me.dgvData.Location = New System.Drawing.Point(8, 562)
         Me.dgvData.Name = "dgvData"
-        Me.dgvData.Size = New System.Drawing.Size(537, 144)
+        Me.dgvData.Size = New System.Drawing.Size(300, 110)
         Me.dgvData.TabIndex = 76
         Me.dgvData.MainView = Me.GridView1
         '
@@ -812,7 +812,7 @@ Partial Class frmProduct
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1100, 900)
+        Me.ClientSize = New System.Drawing.Size(928, 686)
         Me.Controls.Add(Me.lblProductCode)
         Me.Controls.Add(Me.lblMessage)
         Me.Controls.Add(Me.txtProductCode)
