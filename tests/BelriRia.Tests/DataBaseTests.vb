@@ -59,4 +59,16 @@ Public Class DataBaseTests
         Assert.Throws(Of FileNotFoundException)(Function() _db.DoSQL("CREATE TABLE Customer (CustomerID INTEGER)"))
         Assert.False(File.Exists(missing))
     End Sub
+
+    <Fact>
+    Public Sub MainWindowCreatesAMissingTableAndFindsItsFields()
+        Using main As New frmMain()
+            Assert.False(main.DoesTableExist("InvBill"))
+            main.CreateTableInvBill()
+
+            Assert.True(main.DoesTableExist("invbill"))
+            Assert.True(main.CheckFieldExist("InvBill", "AmountTotal"))
+            Assert.False(main.CheckFieldExist("InvBill", "PaidAmount"))
+        End Using
+    End Sub
 End Class
