@@ -1,18 +1,18 @@
 Namespace Global.Support
 Friend NotInheritable Class Holder029
     ''' <summary>
-    ''' Lets the user use the control, or greys it out (Enabled).
+    ''' Enables or disables the control.
     ''' </summary>
-    Friend Shared Sub Invoke(ByVal control As Control, ByVal enabled As Boolean)
-        control.Enabled = enabled
+    Friend Shared Sub Invoke(ByVal control As Control, ByVal value As Boolean)
+        control.Enabled = value
     End Sub
 
-    Friend Shared Sub Apply(ByVal control As Control, ByVal enabled As Boolean)
-        Invoke(control, enabled)
+    Friend Shared Sub Apply(ByVal control As Control, ByVal value As Boolean)
+        Invoke(control, value)
     End Sub
 
-    Friend Shared Sub Run(ByVal control As Control, ByVal enabled As Boolean)
-        Invoke(control, enabled)
+    Friend Shared Sub Run(ByVal control As Control, ByVal value As Boolean)
+        Invoke(control, value)
     End Sub
 End Class
 End Namespace

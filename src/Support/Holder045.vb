@@ -1,29 +1,25 @@
 Namespace Global.Support
 Friend NotInheritable Class Holder045
     ''' <summary>
-    ''' The text that the control shows (its Text).
+    ''' The control's text.
     ''' </summary>
-    Friend Shared Function Invoke(ByVal control As Control) As String
-        Return control.Text
+    Friend Shared Function Invoke(ByVal control As Object) As String
+        Return CStr(control.Text)
     End Function
 
-    Friend Shared Function Apply(ByVal control As Control) As String
+    Friend Shared Function Apply(ByVal control As Object) As String
         Return Invoke(control)
     End Function
 
-    Friend Shared Function Execute(ByVal control As Control) As String
+    Friend Shared Function Execute(ByVal control As Object) As String
         Return Invoke(control)
     End Function
 
-    Friend Shared Function GetValue(ByVal control As Control) As String
+    Friend Shared Function GetValue(ByVal control As Object) As String
         Return Invoke(control)
     End Function
 
-    Friend Shared Function Run(ByVal control As Control) As String
-        Return Invoke(control)
-    End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal control As Control) As String
+    Friend Shared Function Run(ByVal control As Object) As String
         Return Invoke(control)
     End Function
 End Class

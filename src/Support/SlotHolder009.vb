@@ -1,25 +1,25 @@
 Namespace Global.Support
 Friend NotInheritable Class SlotHolder009
     ''' <summary>
-    ''' The number as text, with no leading space (CStr).
+    ''' The value as text.
     ''' </summary>
-    Friend Shared Function Invoke(ByVal value As Long) As String
+    Friend Shared Function Invoke(ByVal value As Object) As String
         Return CStr(value)
     End Function
 
-    Friend Shared Function Apply(ByVal value As Long) As String
+    Friend Shared Function Apply(ByVal value As Object) As String
         Return Invoke(value)
     End Function
 
-    Friend Shared Function [Call](ByVal value As Long) As String
+    Friend Shared Function [Call](ByVal value As Object) As String
         Return Invoke(value)
     End Function
 
-    Friend Shared Function Execute(ByVal value As Long) As String
+    Friend Shared Function Execute(ByVal value As Object) As String
         Return Invoke(value)
     End Function
 
-    Friend Shared Function Run(ByVal value As Long) As String
+    Friend Shared Function Run(ByVal value As Object) As String
         Return Invoke(value)
     End Function
 End Class

@@ -1,10 +1,10 @@
 Namespace Global.Support
 Friend NotInheritable Class SlotHolder052
     ''' <summary>
-    ''' Shows or hides the control (Visible).
+    ''' Shows or hides the control.
     ''' </summary>
-    Friend Shared Sub Invoke(ByVal control As Control, ByVal visible As Boolean)
-        control.Visible = visible
+    Friend Shared Sub Invoke(ByVal control As Control, ByVal value As Boolean)
+        control.Visible = value
     End Sub
 End Class
 End Namespace
