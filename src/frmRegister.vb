@@ -23,7 +23,7 @@ Public Class frmRegister
 
     Private Sub frmRegister_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
-        DontAllowMultiWindowsOnSameID(Me)
+        GC.SuppressFinalize(Me)
     End Sub
 
     Private Sub frmRegister_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
@@ -152,7 +152,7 @@ Public Class frmRegister
             Next
         End If
 
-        If UCase(ArrSerials(0)) = "DEFAULT STRING" Then ArrSerials(0) = UCase(Left(ArrSerials(0), Len(ArrSerials(0)) - 1)) & "0"
+        If UCase(ArrSerials(0)) = "DEFAULT STRING" Then ArrSerials(0) = UCase(Strings.Left(ArrSerials(0), Len(ArrSerials(0)) - 1)) & "0"
         ArrSerials(0) = UCase(ArrSerials(0))
         TxtSerialHDD.Text = UCase(ArrSerials(0))
 
@@ -162,7 +162,7 @@ Public Class frmRegister
             If strChar Like "#" Then MySerialsArray(0) = MySerialsArray(0) & strChar
         Next
         If Len(MySerialsArray(0)) < 10 Then MySerialsArray(0) = MySerialsArray(0) & "0000000000"
-        MySerialsArray(0) = Left(MySerialsArray(0), 10)
+        MySerialsArray(0) = Strings.Left(MySerialsArray(0), 10)
         MySerialsArray(1) = Mid(MySerialsArray(0), 6, 5)
 
         SubName = ""
@@ -217,7 +217,7 @@ Public Class frmRegister
         Else
             intDigits(0) = CInt(Mid(strKey, 1, 1))
             intDigits(1) = CInt(Mid(strKey, 2, 1))
-            strKey = Right(strKey, Len(strKey) - 2)
+            strKey = Strings.Right(strKey, Len(strKey) - 2)
             strLines(0) = Mid(Secret_Key, intDigits(0), 10)
             strLines(1) = Mid(Secret_Key, intDigits(1), 10)
             strKey = Str(Val(strKey) + Val(strLines(0)) - Val(strLines(1)))
