@@ -23,7 +23,15 @@ Public Class frmRegister
 
     Private Sub frmRegister_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
-        GC.SuppressFinalize(Me)
+        DontAllowMultiWindowsOnSameID(Me)
+    End Sub
+
+    ''' <summary>
+    ''' The closed window is already disposed, so its finalizer need not run, as the other windows
+    ''' do at the same point.
+    ''' </summary>
+    Private Sub DontAllowMultiWindowsOnSameID(ByVal window As Form)
+        GC.SuppressFinalize(window)
     End Sub
 
     Private Sub frmRegister_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
