@@ -18,9 +18,82 @@ Partial Public Class frmMain
     Friend WithEvents CompactItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents Worker As System.ComponentModel.BackgroundWorker
 
+    ''' <summary>
+    ''' At start the licence state and the style are read from the registry, and the connection is
+    ''' built on the database path the program keeps; its settings are read only when that file is there.
+    ''' </summary>
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Unload(Me)
+        Dim hasDatabase As Boolean = LoadLicenseState()
+        ApplyStyleSettings()
+        DatabaseModule.Connection = DatabaseModule.OpenConnection(DatabaseModule.LabelText)
+        If hasDatabase Then DatabaseModule.LoadSettings()
     End Sub
+
+#Region "Private Methods"
+    ''' <summary>
+    ''' Returns True only when the path stored as LastUsername names an existing file; Dir returns
+    ''' an empty string when nothing matches. Writing under LocalMachine needs administrator rights,
+    ''' and the calls throw without them.
+    ''' </summary>
+    Private Function LoadLicenseState() As Boolean
+        Dim reg As Microsoft.Win32.RegistryKey
+        Dim sNewPath As String
+        Dim sConVal As String
+        Dim bResponse As Boolean
+
+        reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\BelriRia", True)
+        bResponse = reg Is Nothing
+        If bResponse Then
+            ' First run: the key is missing, so it is created with defaults before it is read
+            ' back.
+            reg = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\BelriRia")
+            ' Concatenating with "" turns a Nothing label into an empty string, which SetValue
+            ' accepts.
+            reg.SetValue("LastUsername", DatabaseModule.LabelText & "")
+            reg.SetValue("StartControl", "False")
+            reg.SetValue("StartMenuType", 0)
+            _isInitialized = False
+            _themeIndex = CByte(0)
+            sNewPath = CStr(reg.GetValue("LastUsername", 0))
+            bResponse = Dir(sNewPath) <> ""
+            If bResponse Then
+                _companyName = CStr(reg.GetValue("LastUsername", 0))
+                Return True
+            Else
+                Return False
+            End If
+        Else
+            ' StartControl may be the string "False" written above or a Boolean stored as text by
+            ' SaveLicenseState; CBool parses both.
+            _isInitialized = CBool(reg.GetValue("StartControl", 0))
+            ' CByte throws an OverflowException if the stored value is outside 0 to 255.
+            _themeIndex = CByte(reg.GetValue("StartMenuType", 0))
+            sConVal = CStr(reg.GetValue("LastUsername", 0))
+            bResponse = Dir(sConVal) <> ""
+            If bResponse Then
+                _companyName = CStr(reg.GetValue("LastUsername", 0))
+                Return True
+            Else
+                Return False
+            End If
+        End If
+
+    End Function
+    '
+    Private Sub SaveLicenseState()
+        ' Writes back the three values LoadLicenseState reads, creating the key if it was deleted
+        ' meanwhile.
+        Dim reg As Microsoft.Win32.RegistryKey
+
+        reg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\BelriRia", True)
+        If reg Is Nothing Then reg = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\BelriRia")
+        reg.SetValue("LastUsername", _companyName)
+        reg.SetValue("StartControl", _isInitialized)
+        reg.SetValue("StartMenuType", _themeIndex)
+        reg.Close()
+
+    End Sub
+#End Region
 
     ''' <summary>
     ''' Raised only when closing was not cancelled in OnFormClosing.
