@@ -11,10 +11,10 @@ Partial Public Class arBarcodeA4
     ''' since lngCurrentItem is 1-based.
     ''' </summary>
     Private Sub Detail1_Format(sender As Object, e As EventArgs) Handles Detail1.Format
-        Barcode1.Text = CStr(frmBarcodeMain.dgvItems.Rows(lngCurrentItem - 1).Cells(0).Value)
-        txtProductName.Text = CStr(frmBarcodeMain.dgvItems.Rows(lngCurrentItem - 1).Cells(1).Value)
+        Barcode1.Text = CStr(frmBarcodeMain.listBarcode.Rows(lngCurrentItem - 1).Cells(0).Value)
+        txtProductName.Text = CStr(frmBarcodeMain.listBarcode.Rows(lngCurrentItem - 1).Cells(1).Value)
         ' Cell 2 must convert to Double; for example, 3.5 prints as "Price: 3.50 €".
-        txtPriceCash.Text = "Price: " & Format(CDbl(frmBarcodeMain.dgvItems.Rows(lngCurrentItem - 1).Cells(2).Value), "0.00") & " €"
+        txtPriceCash.Text = "Price: " & Format(CDbl(frmBarcodeMain.listBarcode.Rows(lngCurrentItem - 1).Cells(2).Value), "0.00") & " €"
 
         If Support.AppFlags.IsQuietMode Then
             lblDemo.Text = "DEMO"
@@ -31,13 +31,13 @@ Partial Public Class arBarcodeA4
             lngCurrentItem = lngCurrentItem + 1
             ' After the last row's final copy, lngCurrentItem passes RowCount, and this guard
             ' stops a read beyond the grid.
-            If lngCurrentItem <= frmBarcodeMain.dgvItems.RowCount Then
-                lngItemCntr = CInt(frmBarcodeMain.dgvItems.Rows(lngCurrentItem - 1).Cells(3).Value)
+            If lngCurrentItem <= frmBarcodeMain.listBarcode.RowCount Then
+                lngItemCntr = CInt(frmBarcodeMain.listBarcode.Rows(lngCurrentItem - 1).Cells(3).Value)
             End If
         End If
 
         If File.Exists(Support.DatabaseModule.MessageText & Support.RecordStore.Defaults.LogoFile) Then
-            If frmBarcodeMain.chkShowLogo.Checked Then
+            If frmBarcodeMain.ShowLogoCheckBox.Checked Then
                 Picture1.Image = Image.FromFile(Support.DatabaseModule.MessageText & Support.RecordStore.Defaults.LogoFile)
                 Picture1.SizeMode = DataDynamics.ActiveReports.SizeModes.Zoom
                 Picture1.Visible = True
@@ -68,7 +68,7 @@ Partial Public Class arBarcodeA4
         mySettings.PaperKind = System.Drawing.Printing.PaperKind.Letter
 
         With frmBarcodeMain
-            Select Case .cboLetterSize.SelectedIndex
+            Select Case .BarcodeStyleComboBox.SelectedIndex
                 Case 0
                     Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
                 Case 1
@@ -77,7 +77,7 @@ Partial Public Class arBarcodeA4
                     Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
             End Select
 
-            Select Case .cboIncludeLabels.SelectedIndex
+            Select Case .BarcodeBoxComboBox.SelectedIndex
                 Case 0
                     Shape1.Visible = True
                     Exit Select
@@ -91,7 +91,7 @@ Partial Public Class arBarcodeA4
                     Exit Select
             End Select
 
-            Select Case .cboLabelType.SelectedIndex
+            Select Case .BarcodeShapeComboBox.SelectedIndex
                 Case 0
                     Shape1.Style = DataDynamics.ActiveReports.ShapeType.RoundRect
                     Exit Select
@@ -111,11 +111,11 @@ Partial Public Class arBarcodeA4
         lngTotalItems = 0
         ' Cell 3 of each row is its quantity, so the total here is the number of labels FetchData
         ' will allow.
-        For intRow = 0 To frmBarcodeMain.dgvItems.RowCount - 1
-            lngTotalItems = CInt(lngTotalItems + frmBarcodeMain.dgvItems.Rows(intRow).Cells(3).Value)
+        For intRow = 0 To frmBarcodeMain.listBarcode.RowCount - 1
+            lngTotalItems = CInt(lngTotalItems + frmBarcodeMain.listBarcode.Rows(intRow).Cells(3).Value)
         Next
         ' Reads row 0, so the grid needs at least one row before the report starts.
-        lngItemCntr = CInt(frmBarcodeMain.dgvItems.Rows(0).Cells(3).Value)
+        lngItemCntr = CInt(frmBarcodeMain.listBarcode.Rows(0).Cells(3).Value)
         lngCurrentItem = 1
 
     End Sub

@@ -10,10 +10,10 @@ Partial Public Class frmBarcodeMain
     Friend WithEvents ElephantItem As DevComponents.DotNetBar.ButtonItem
 
     Private Sub ValidateInput(sender As Object, e As EventArgs)
-        Dim isDone As Boolean = Holder043.Invoke(SearchBox)
+        Dim isDone As Boolean = Holder043.Invoke(txtSearch)
     End Sub
 
-    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         Dim keyCode As Keys = PurchaseLedger.Invoke(e)
 
         ' Select Case takes the first matching Case, so a key listed under more than one stored
@@ -31,7 +31,7 @@ Partial Public Class frmBarcodeMain
         End Select
     End Sub
 
-    Private Sub InitializeForm(sender As Object, e As EventArgs)
+    Private Sub InitializeForm(sender As Object, e As EventArgs) Handles MyBase.Load
         FuelHolder.InvokeStatic(LocaleHolder.InvokeStatic(StringTable2.GetString(538), Support.ConstantTable.ReadSingle(4668), CType(Support.ConstantTable.ReadInt32(4672), FontStyle), CType(Support.ConstantTable.ReadInt32(4676), GraphicsUnit), CByte(Support.ConstantTable.ReadInt32(4680))))
         Holder049.Invoke(Me, Support.ConstantTable.ReadInt32(4684) <> 0)
         VesperHolder.Invoke(Me, Support.ConstantTable.ReadInt32(4688) <> 0)
@@ -52,13 +52,13 @@ Partial Public Class frmBarcodeMain
         AppFlags.StateFlag = Support.ConstantTable.ReadInt32(4712) <> 0
 
         ' Mode and source are set before the suggestion list is attached. The list is filled
-        ' completely before it is handed to SearchBox.
-        InstanceHolder059.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4716), AutoCompleteMode))
-        QuoteHolder2.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4720), AutoCompleteSource))
+        ' completely before it is handed to txtSearch.
+        InstanceHolder059.Invoke(txtSearch, CType(Support.ConstantTable.ReadInt32(4716), AutoCompleteMode))
+        QuoteHolder2.Invoke(txtSearch, CType(Support.ConstantTable.ReadInt32(4720), AutoCompleteSource))
 
         Dim suggestions As AutoCompleteStringCollection = SelfHolder126.InvokeStatic()
         Call LoadRecords(suggestions)
-        InstanceHolder124.Invoke(SearchBox, suggestions)
+        InstanceHolder124.Invoke(txtSearch, suggestions)
     End Sub
 
     Private Sub FillSelectionLists()
@@ -69,33 +69,33 @@ Partial Public Class frmBarcodeMain
         ' The start, end and step come from the table. If the step points away from the end, no
         ' items are added. A zero step never ends.
         For firstIndex As Integer = Support.ConstantTable.ReadInt32(4732) To Support.ConstantTable.ReadInt32(4740) Step Support.ConstantTable.ReadInt32(4736)
-            SlotHolder029.Invoke(InstanceHolder076.Invoke(FirstCombo), firstIndex)
+            SlotHolder029.Invoke(InstanceHolder076.Invoke(BeginA5ComboBox), firstIndex)
         Next
-        AppearanceHelper.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4744))
+        AppearanceHelper.Invoke(BeginA5ComboBox, Support.ConstantTable.ReadInt32(4744))
 
         For secondIndex As Integer = Support.ConstantTable.ReadInt32(4748) To Support.ConstantTable.ReadInt32(4756) Step Support.ConstantTable.ReadInt32(4752)
-            SlotHolder029.Invoke(InstanceHolder076.Invoke(SecondCombo), secondIndex)
+            SlotHolder029.Invoke(InstanceHolder076.Invoke(BeginA7ComboBox), secondIndex)
         Next
-        AppearanceHelper.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4760))
+        AppearanceHelper.Invoke(BeginA7ComboBox, Support.ConstantTable.ReadInt32(4760))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6523))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6550))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6569))
-        AppearanceHelper.Invoke(ThirdCombo, Support.ConstantTable.ReadInt32(4764))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeStyleComboBox), StringTable2.GetString(6523))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeStyleComboBox), StringTable2.GetString(6550))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeStyleComboBox), StringTable2.GetString(6569))
+        AppearanceHelper.Invoke(BarcodeStyleComboBox, Support.ConstantTable.ReadInt32(4764))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6584))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6609))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6632))
-        AppearanceHelper.Invoke(FourthCombo, Support.ConstantTable.ReadInt32(4768))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeBoxComboBox), StringTable2.GetString(6584))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeBoxComboBox), StringTable2.GetString(6609))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeBoxComboBox), StringTable2.GetString(6632))
+        AppearanceHelper.Invoke(BarcodeBoxComboBox, Support.ConstantTable.ReadInt32(4768))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeCombo), StringTable2.GetString(6655))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeCombo), StringTable2.GetString(6696))
-        AppearanceHelper.Invoke(BarcodeShapeCombo, Support.ConstantTable.ReadInt32(4772))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeComboBox), StringTable2.GetString(6655))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeComboBox), StringTable2.GetString(6696))
+        AppearanceHelper.Invoke(BarcodeShapeComboBox, Support.ConstantTable.ReadInt32(4772))
 
         ' CByte throws OverflowException if the stored value is outside 0 to 255.
         ConfigLevel = CByte(Support.ConstantTable.ReadInt32(4776))
-        Holder029.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4780) <> 0)
-        Holder029.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4784) <> 0)
+        Holder029.Invoke(BeginA5ComboBox, Support.ConstantTable.ReadInt32(4780) <> 0)
+        Holder029.Invoke(BeginA7ComboBox, Support.ConstantTable.ReadInt32(4784) <> 0)
     End Sub
 
     ''' <summary>
@@ -103,12 +103,12 @@ Partial Public Class frmBarcodeMain
     ''' query.
     ''' </summary>
     Private Sub ConfigureAutoComplete()
-        InstanceHolder059.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4788), AutoCompleteMode))
-        QuoteHolder2.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4792), AutoCompleteSource))
+        InstanceHolder059.Invoke(txtSearch, CType(Support.ConstantTable.ReadInt32(4788), AutoCompleteMode))
+        QuoteHolder2.Invoke(txtSearch, CType(Support.ConstantTable.ReadInt32(4792), AutoCompleteSource))
 
         Dim suggestions As AutoCompleteStringCollection = SelfHolder126.InvokeStatic()
         Call LoadRecords(suggestions)
-        InstanceHolder124.Invoke(SearchBox, suggestions)
+        InstanceHolder124.Invoke(txtSearch, suggestions)
     End Sub
 
     Private Sub LoadRecords(suggestions As AutoCompleteStringCollection)
@@ -147,7 +147,7 @@ Partial Public Class frmBarcodeMain
         End Try
     End Sub
 
-    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         SlotHolder062.Invoke(Me)
     End Sub
 

@@ -6,7 +6,6 @@ Partial Class frmBarcodeMain
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentLayout()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBarcodeMain))
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
@@ -45,6 +44,35 @@ Partial Class frmBarcodeMain
         Me.SuperTabItem2 = New DevComponents.DotNetBar.SuperTabItem()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.btnSave = New System.Windows.Forms.Button()
+        Me.ItemA4 = New DevComponents.DotNetBar.ButtonItem()
+        Me.ItemA5Horse = New DevComponents.DotNetBar.ButtonItem()
+        Me.ItemA7Horse = New DevComponents.DotNetBar.ButtonItem()
+        Me.ItemA7Elephant = New DevComponents.DotNetBar.ButtonItem()
+        Me.ItemLoadData = New DevComponents.DotNetBar.ButtonItem()
+        Me.ItemLoadText = New DevComponents.DotNetBar.ButtonItem()
+        Me.ItemSaveText = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnPrint = New System.Windows.Forms.Button()
+        Me.HeaderControl = New System.Windows.Forms.TableLayoutPanel()
+        Me.CaptionLabel = New System.Windows.Forms.Label()
+        Me.lblMode = New System.Windows.Forms.Label()
+        Me.BeginA5ComboBox = New System.Windows.Forms.ComboBox()
+        Me.BeginA7ComboBox = New System.Windows.Forms.ComboBox()
+        Me.BarcodeStyleComboBox = New System.Windows.Forms.ComboBox()
+        Me.BarcodeBoxComboBox = New System.Windows.Forms.ComboBox()
+        Me.BarcodeShapeComboBox = New System.Windows.Forms.ComboBox()
+        Me.ShowLogoCheckBox = New System.Windows.Forms.CheckBox()
+        Me.PreviewButton = New System.Windows.Forms.Button()
+        Me.lblAlignment = New System.Windows.Forms.Label()
+        Me.cmbAlignment = New System.Windows.Forms.ComboBox()
+        Me.chkXAlignment = New System.Windows.Forms.CheckBox()
+        Me.chkYAlignment = New System.Windows.Forms.CheckBox()
+        Me.lblPosition = New System.Windows.Forms.Label()
+        Me.FirstOption = New System.Windows.Forms.CheckBox()
+        Me.SecondOption = New System.Windows.Forms.CheckBox()
+        Me.ChangeToScanCheck = New System.Windows.Forms.CheckBox()
+        Me.cmbCatagoryFilter = New System.Windows.Forms.ComboBox()
+        Me.ItemsBindingSource = New System.Windows.Forms.BindingSource()
+        Me.ItemsBindingNavigator = New System.Windows.Forms.BindingNavigator(True)
         Me.MetroToolbar1.SuspendLayout()
         CType(Me.STC1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.STC1.SuspendLayout()
@@ -71,7 +99,7 @@ Partial Class frmBarcodeMain
         Me.MetroToolbar1.Expanded = True
         Me.MetroToolbar1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MetroToolbar1.ForeColor = System.Drawing.Color.Black
-        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnBack2Item, Me.btnFirstItem, Me.btnPreviousItem, Me.btnNextItem, Me.btnLastItem, Me.btnAddNewItem, Me.btnSaveItem, Me.btnDeleteItem})
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnBack2Item, Me.btnFirstItem, Me.btnPreviousItem, Me.btnNextItem, Me.btnLastItem, Me.btnAddNewItem, Me.btnSaveItem, Me.btnDeleteItem, Me.ItemA4, Me.ItemA5Horse, Me.ItemA7Horse, Me.ItemA7Elephant, Me.ItemLoadData, Me.ItemLoadText, Me.ItemSaveText})
         Me.MetroToolbar1.LicenseKey = "PLACEHOLDER-LICENSE-KEY"
         Me.MetroToolbar1.Location = New System.Drawing.Point(0, 30)
         Me.MetroToolbar1.Name = "MetroToolbar1"
@@ -98,7 +126,6 @@ Partial Class frmBarcodeMain
         '
         Me.btnBack2Item.BeginGroup = True
         Me.btnBack2Item.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnBack2Item.Image = CType(resources.GetObject("btnBack2Item.Icon"), System.Drawing.Image)
         Me.btnBack2Item.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnBack2Item.Name = "btnBack2Item"
         Me.btnBack2Item.Text = "Cancel"
@@ -107,7 +134,6 @@ Partial Class frmBarcodeMain
         '
         Me.btnFirstItem.BeginGroup = True
         Me.btnFirstItem.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnFirstItem.Image = CType(resources.GetObject("btnFirstItem.Icon"), System.Drawing.Image)
         Me.btnFirstItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFirstItem.Name = "btnFirstItem"
         Me.btnFirstItem.Text = "First"
@@ -115,7 +141,6 @@ Partial Class frmBarcodeMain
         'btnPreviousItem
         '
         Me.btnPreviousItem.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPreviousItem.Image = CType(resources.GetObject("btnPreviousItem.Icon"), System.Drawing.Image)
         Me.btnPreviousItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPreviousItem.Name = "btnPreviousItem"
         Me.btnPreviousItem.Text = "Previous"
@@ -124,7 +149,6 @@ Partial Class frmBarcodeMain
         '
         Me.btnNextItem.BeginGroup = True
         Me.btnNextItem.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnNextItem.Image = CType(resources.GetObject("btnNextItem.Icon"), System.Drawing.Image)
         Me.btnNextItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNextItem.Name = "btnNextItem"
         Me.btnNextItem.Text = "Next"
@@ -133,7 +157,6 @@ Partial Class frmBarcodeMain
         '
         Me.btnLastItem.BeginGroup = True
         Me.btnLastItem.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnLastItem.Image = CType(resources.GetObject("btnLastItem.Icon"), System.Drawing.Image)
         Me.btnLastItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnLastItem.Name = "btnLastItem"
         Me.btnLastItem.Text = "Last"
@@ -142,7 +165,6 @@ Partial Class frmBarcodeMain
         '
         Me.btnAddNewItem.BeginGroup = True
         Me.btnAddNewItem.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAddNewItem.Image = CType(resources.GetObject("btnAddNewItem.Icon"), System.Drawing.Image)
         Me.btnAddNewItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAddNewItem.Name = "btnAddNewItem"
         Me.btnAddNewItem.Text = "Add New"
@@ -150,7 +172,6 @@ Partial Class frmBarcodeMain
         'btnSaveItem
         '
         Me.btnSaveItem.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSaveItem.Image = CType(resources.GetObject("btnSaveItem.Icon"), System.Drawing.Image)
         Me.btnSaveItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSaveItem.Name = "btnSaveItem"
         Me.btnSaveItem.Text = "Save"
@@ -159,10 +180,51 @@ Partial Class frmBarcodeMain
         '
         Me.btnDeleteItem.BeginGroup = True
         Me.btnDeleteItem.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDeleteItem.Image = CType(resources.GetObject("btnDeleteItem.Image"), System.Drawing.Image)
         Me.btnDeleteItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDeleteItem.Name = "btnDeleteItem"
         Me.btnDeleteItem.Text = "Close"
+        '
+        'ItemA4
+        '
+        Me.ItemA4.BeginGroup = True
+        Me.ItemA4.Name = "ItemA4"
+        Me.ItemA4.Text = "A4"
+        '
+        'ItemA5Horse
+        '
+        Me.ItemA5Horse.BeginGroup = True
+        Me.ItemA5Horse.Name = "ItemA5Horse"
+        Me.ItemA5Horse.Text = "A5 Horse"
+        '
+        'ItemA7Horse
+        '
+        Me.ItemA7Horse.BeginGroup = True
+        Me.ItemA7Horse.Name = "ItemA7Horse"
+        Me.ItemA7Horse.Text = "A7 Horse"
+        '
+        'ItemA7Elephant
+        '
+        Me.ItemA7Elephant.BeginGroup = True
+        Me.ItemA7Elephant.Name = "ItemA7Elephant"
+        Me.ItemA7Elephant.Text = "A7 Elephant"
+        '
+        'ItemLoadData
+        '
+        Me.ItemLoadData.BeginGroup = True
+        Me.ItemLoadData.Name = "ItemLoadData"
+        Me.ItemLoadData.Text = "Load Items"
+        '
+        'ItemLoadText
+        '
+        Me.ItemLoadText.BeginGroup = True
+        Me.ItemLoadText.Name = "ItemLoadText"
+        Me.ItemLoadText.Text = "Import"
+        '
+        'ItemSaveText
+        '
+        Me.ItemSaveText.BeginGroup = True
+        Me.ItemSaveText.Name = "ItemSaveText"
+        Me.ItemSaveText.Text = "Export"
         '
         'STC1
         '
@@ -273,7 +335,6 @@ Partial Class frmBarcodeMain
         'btnSearch
         '
         Me.btnSearch.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSearch.Image = CType(resources.GetObject("btnSearch.Image"), System.Drawing.Image)
         Me.btnSearch.Location = New System.Drawing.Point(656, 16)
         Me.btnSearch.Name = "btnSearch"
         Me.btnSearch.Size = New System.Drawing.Size(86, 29)
@@ -443,6 +504,7 @@ Partial Class frmBarcodeMain
         'SuperTabControlPanel2
         '
         Me.SuperTabControlPanel2.Controls.Add(Me.WRV)
+        Me.SuperTabControlPanel2.Controls.Add(Me.btnPrint)
         Me.SuperTabControlPanel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SuperTabControlPanel2.Location = New System.Drawing.Point(0, 30)
         Me.SuperTabControlPanel2.Name = "SuperTabControlPanel2"
@@ -486,7 +548,6 @@ Partial Class frmBarcodeMain
         Me.btnClose.FlatAppearance.BorderColor = System.Drawing.Color.White
         Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnClose.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.btnClose.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnClose.Location = New System.Drawing.Point(138, 9)
         Me.btnClose.Name = "btnClose"
@@ -503,7 +564,6 @@ Partial Class frmBarcodeMain
         Me.btnSave.FlatAppearance.BorderColor = System.Drawing.Color.White
         Me.btnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSave.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
         Me.btnSave.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnSave.Location = New System.Drawing.Point(57, 9)
         Me.btnSave.Name = "btnSave"
@@ -513,6 +573,175 @@ Partial Class frmBarcodeMain
         Me.btnSave.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnSave.UseVisualStyleBackColor = True
         '
+        'btnPrint
+        '
+        Me.btnPrint.Dock = System.Windows.Forms.DockStyle.Top
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Size = New System.Drawing.Size(1178, 30)
+        Me.btnPrint.TabIndex = 111
+        Me.btnPrint.Text = "Print"
+        Me.btnPrint.UseVisualStyleBackColor = True
+        '
+        'HeaderControl
+        '
+        Me.HeaderControl.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.HeaderControl.ColumnCount = 10
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 118.0!))
+        Me.HeaderControl.Location = New System.Drawing.Point(0, 608)
+        Me.HeaderControl.Name = "HeaderControl"
+        Me.HeaderControl.RowCount = 2
+        Me.HeaderControl.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 34.0!))
+        Me.HeaderControl.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 34.0!))
+        Me.HeaderControl.Size = New System.Drawing.Size(1180, 70)
+        Me.HeaderControl.TabIndex = 123
+        Me.HeaderControl.Controls.Add(Me.CaptionLabel, 0, 0)
+        Me.HeaderControl.Controls.Add(Me.lblMode, 1, 0)
+        Me.HeaderControl.Controls.Add(Me.lblAlignment, 2, 0)
+        Me.HeaderControl.Controls.Add(Me.cmbAlignment, 3, 0)
+        Me.HeaderControl.Controls.Add(Me.chkXAlignment, 4, 0)
+        Me.HeaderControl.Controls.Add(Me.chkYAlignment, 5, 0)
+        Me.HeaderControl.Controls.Add(Me.lblPosition, 6, 0)
+        Me.HeaderControl.Controls.Add(Me.BeginA5ComboBox, 7, 0)
+        Me.HeaderControl.Controls.Add(Me.BeginA7ComboBox, 8, 0)
+        Me.HeaderControl.Controls.Add(Me.PreviewButton, 9, 0)
+        Me.HeaderControl.Controls.Add(Me.BarcodeStyleComboBox, 0, 1)
+        Me.HeaderControl.Controls.Add(Me.BarcodeBoxComboBox, 1, 1)
+        Me.HeaderControl.Controls.Add(Me.BarcodeShapeComboBox, 2, 1)
+        Me.HeaderControl.Controls.Add(Me.ShowLogoCheckBox, 3, 1)
+        Me.HeaderControl.Controls.Add(Me.FirstOption, 4, 1)
+        Me.HeaderControl.Controls.Add(Me.SecondOption, 5, 1)
+        Me.HeaderControl.Controls.Add(Me.ChangeToScanCheck, 6, 1)
+        Me.HeaderControl.Controls.Add(Me.cmbCatagoryFilter, 7, 1)
+        Me.HeaderControl.Controls.Add(Me.ItemsBindingNavigator, 8, 1)
+        '
+        'CaptionLabel
+        '
+        Me.CaptionLabel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CaptionLabel.Name = "CaptionLabel"
+        Me.CaptionLabel.Text = "Barcode"
+        Me.CaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblMode
+        '
+        Me.lblMode.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblMode.Name = "lblMode"
+        Me.lblMode.Text = "Mode"
+        Me.lblMode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblAlignment
+        '
+        Me.lblAlignment.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblAlignment.Name = "lblAlignment"
+        Me.lblAlignment.Text = "Alignment"
+        Me.lblAlignment.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'cmbAlignment
+        '
+        Me.cmbAlignment.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.cmbAlignment.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbAlignment.Name = "cmbAlignment"
+        '
+        'chkXAlignment
+        '
+        Me.chkXAlignment.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.chkXAlignment.Name = "chkXAlignment"
+        Me.chkXAlignment.Text = "X"
+        '
+        'chkYAlignment
+        '
+        Me.chkYAlignment.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.chkYAlignment.Name = "chkYAlignment"
+        Me.chkYAlignment.Text = "Y"
+        '
+        'lblPosition
+        '
+        Me.lblPosition.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblPosition.Name = "lblPosition"
+        Me.lblPosition.Text = "Start"
+        Me.lblPosition.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'BeginA5ComboBox
+        '
+        Me.BeginA5ComboBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BeginA5ComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.BeginA5ComboBox.Name = "BeginA5ComboBox"
+        '
+        'BeginA7ComboBox
+        '
+        Me.BeginA7ComboBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BeginA7ComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.BeginA7ComboBox.Name = "BeginA7ComboBox"
+        '
+        'PreviewButton
+        '
+        Me.PreviewButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PreviewButton.Name = "PreviewButton"
+        Me.PreviewButton.Text = "Preview"
+        Me.PreviewButton.UseVisualStyleBackColor = True
+        '
+        'BarcodeStyleComboBox
+        '
+        Me.BarcodeStyleComboBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BarcodeStyleComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.BarcodeStyleComboBox.Name = "BarcodeStyleComboBox"
+        '
+        'BarcodeBoxComboBox
+        '
+        Me.BarcodeBoxComboBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BarcodeBoxComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.BarcodeBoxComboBox.Name = "BarcodeBoxComboBox"
+        '
+        'BarcodeShapeComboBox
+        '
+        Me.BarcodeShapeComboBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BarcodeShapeComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.BarcodeShapeComboBox.Name = "BarcodeShapeComboBox"
+        '
+        'ShowLogoCheckBox
+        '
+        Me.ShowLogoCheckBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ShowLogoCheckBox.Name = "ShowLogoCheckBox"
+        Me.ShowLogoCheckBox.Text = "Show logo"
+        '
+        'FirstOption
+        '
+        Me.FirstOption.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FirstOption.Name = "FirstOption"
+        Me.FirstOption.Text = "Option 1"
+        '
+        'SecondOption
+        '
+        Me.SecondOption.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SecondOption.Name = "SecondOption"
+        Me.SecondOption.Text = "Option 2"
+        '
+        'ChangeToScanCheck
+        '
+        Me.ChangeToScanCheck.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ChangeToScanCheck.Name = "ChangeToScanCheck"
+        Me.ChangeToScanCheck.Text = "Scan"
+        '
+        'cmbCatagoryFilter
+        '
+        Me.cmbCatagoryFilter.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.cmbCatagoryFilter.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbCatagoryFilter.Name = "cmbCatagoryFilter"
+        '
+        'ItemsBindingNavigator
+        '
+        Me.ItemsBindingNavigator.Dock = System.Windows.Forms.DockStyle.None
+        Me.ItemsBindingNavigator.Name = "ItemsBindingNavigator"
+        '
         'frmBarcodeMain
         '
         Me.Appearance.BackColor = System.Drawing.SystemColors.Control
@@ -520,13 +749,13 @@ Partial Class frmBarcodeMain
         Me.Appearance.Options.UseFont = True
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(1180, 608)
+        Me.ClientSize = New System.Drawing.Size(1180, 678)
+        Me.Controls.Add(Me.HeaderControl)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.STC1)
         Me.Controls.Add(Me.MetroToolbar1)
         Me.Font = New System.Drawing.Font("Arial", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "frmBarcodeMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -579,4 +808,19 @@ Partial Class frmBarcodeMain
     Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Friend WithEvents HeaderControl As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents lblMode As System.Windows.Forms.Label
+    Friend WithEvents lblAlignment As System.Windows.Forms.Label
+    Friend WithEvents cmbAlignment As System.Windows.Forms.ComboBox
+    Friend WithEvents chkXAlignment As System.Windows.Forms.CheckBox
+    Friend WithEvents chkYAlignment As System.Windows.Forms.CheckBox
+    Friend WithEvents lblPosition As System.Windows.Forms.Label
+    Friend WithEvents FirstOption As System.Windows.Forms.CheckBox
+    Friend WithEvents SecondOption As System.Windows.Forms.CheckBox
+    Friend WithEvents ChangeToScanCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents cmbCatagoryFilter As System.Windows.Forms.ComboBox
+    Friend WithEvents ItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ItemsBindingNavigator As System.Windows.Forms.BindingNavigator
 End Class

@@ -34,6 +34,19 @@ Namespace Global.Support
             Public Active As Integer
         End Structure
 
+        ''' <summary>
+        ''' The program's stored defaults, read by the windows and reports; copied on assignment like
+        ''' Product.
+        ''' </summary>
+        Public Defaults As RecordStore.DefaultsRecord
+
+        Public Structure DefaultsRecord
+            ''' <summary>The barcode label settings read from the database before labels print.</summary>
+            Public BarcodeSettings As String
+            ''' <summary>The logo's file name, under the program's data folder.</summary>
+            Public LogoFile As String
+        End Structure
+
         Public Structure ReceiptRecord
             Public Id As Integer
             Public Name As String

@@ -7,6 +7,9 @@ Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits System.Windows.Forms.Form
+
+        ''' <summary>The form's look settings; they keep their values and change nothing else.</summary>
+        Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
     End Class
 
     Public NotInheritable Class XtraMessageBox

@@ -1,0 +1,14 @@
+Namespace Global.Support
+Friend NotInheritable Class SlotHolder061
+    ''' <summary>
+    ''' Sets whether the grid shows its row headers (RowHeadersVisible).
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal grid As DataGridView, ByVal value As Boolean)
+        grid.RowHeadersVisible = value
+    End Sub
+
+    Friend Shared Sub Apply(ByVal grid As DataGridView, ByVal value As Boolean)
+        Invoke(grid, value)
+    End Sub
+End Class
+End Namespace
