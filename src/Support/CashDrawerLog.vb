@@ -1,0 +1,18 @@
+Namespace Global.Support
+Friend NotInheritable Class CashDrawerLog
+    ''' <summary>
+    ''' Shows the text in a message box and gives back how it was closed.
+    ''' </summary>
+    Friend Shared Function Invoke(ByVal text As String) As DialogResult
+        Return MessageBox.Show(text)
+    End Function
+
+    Friend Shared Function Execute(ByVal text As String) As DialogResult
+        Return Invoke(text)
+    End Function
+
+    Friend Shared Function Run(ByVal text As String) As DialogResult
+        Return Invoke(text)
+    End Function
+End Class
+End Namespace

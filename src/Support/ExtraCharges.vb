@@ -1,0 +1,14 @@
+Namespace Global.Support
+Friend NotInheritable Class ExtraCharges
+    ''' <summary>
+    ''' Enables or disables the control.
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal control As Control, ByVal value As Boolean)
+        control.Enabled = value
+    End Sub
+
+    Friend Shared Sub Apply(ByVal control As Control, ByVal value As Boolean)
+        Invoke(control, value)
+    End Sub
+End Class
+End Namespace

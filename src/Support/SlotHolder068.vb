@@ -1,0 +1,14 @@
+Namespace Global.Support
+Friend NotInheritable Class SlotHolder068
+    ''' <summary>
+    ''' Sets the font that every grid appearance uses by default.
+    ''' </summary>
+    Friend Shared Sub Create(ByVal font As Font)
+        DevExpress.Utils.AppearanceObject.DefaultFont = font
+    End Sub
+
+    Friend Shared Sub Execute(ByVal font As Font)
+        Create(font)
+    End Sub
+End Class
+End Namespace
