@@ -5,7 +5,7 @@ Imports Support
 Partial Public Class frmCustomer
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub SaveCustomer2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SaveCustomer2(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdApply.Click
 
         If txtNameEnglish.Text = "" Or String.IsNullOrEmpty(txtNameEnglish.Text) Or txtNameEnglish.Text.Length = 0 Then
             Dim result As DialogResult = MessageBox.Show(PubTranslate.Translate(71785), Msg, MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
@@ -18,13 +18,13 @@ Partial Public Class frmCustomer
         Else
             If txtNameEnglish.Text.ToLower() <> LCase(txtNameEnglish.Tag) Then
                 DatabaseModule.SqlText = "" & Trim(txtNameEnglish.Text).Replace("'", "''") & ""
-                If _dataBase.RunCount(DatabaseModule.SqlText) > 0 Then
+                If _dataBase.RecordCount(DatabaseModule.SqlText) > 0 Then
                     Dim result As DialogResult = MessageBox.Show("" & Trim(txtNameEnglish.Text) & "", "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     txtNameEnglish.Focus()
                     Exit Sub
                 End If
             End If
-            SaveCustomer()
+            SaveCustomer(sender, e)
         End If
 
     End Sub

@@ -50,7 +50,7 @@ Partial Public Class frmCustomer
         _customerTable.Columns.Add(StringTable2.GetString(53590), GetType(String))
         _customerTable.Columns.Add(StringTable2.GetString(53628), GetType(String))
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
         rowCount = 0
         While DatabaseModule.Reader.Read()

@@ -15,10 +15,10 @@ Partial Public Class frmCustomer
     ''' Each function key acts only while its matching screen button allows it, so a key can never
     ''' do what a disabled or hidden button would not.
     ''' </summary>
-    Private Sub FormKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub FormKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F8
-                If cmdNew.Enabled Then OnSaveClick(sender, e)
+                If cmdNew.Enabled Then SaveCustomer2(sender, e)
             Case Keys.F9
                 If cmdDelete.Enabled Then StartEditing(sender, e)
             Case Keys.F10
@@ -59,15 +59,15 @@ Partial Public Class frmCustomer
         End If
         ' The screen starts with no customer selected and its edit fields locked until a record is
         ' chosen.
-        txtCusID.Text = ""
+        txtCustomerID.Text = ""
         SetControlsEnabled(False)
-        grdCustomer.DataSource = LoadCustomerTable()
+        dgvData.DataSource = LoadCustomers()
     End Sub
 
 
-    Private Sub FormClosedHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FormClosedHandler(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Settings are saved before ClearMemory runs, so they are read from the form as it stood.
-        SaveFormSetting(Me)
+        Support.WindowLifecycle.SaveWindowSettings(Me)
         ClearMemory(Me)
     End Sub
 

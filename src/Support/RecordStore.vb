@@ -25,6 +25,18 @@ Namespace Global.Support
         ''' </summary>
         Public Receipt As RecordStore.ReceiptRecord
 
+        ''' <summary>
+        ''' The program's default settings, copied on assignment like Product.
+        ''' </summary>
+        Public Defaults As RecordStore.DefaultsRecord
+
+        Public Structure DefaultsRecord
+            ''' <summary>
+            ''' The company whose records the windows list.
+            ''' </summary>
+            Public MasterCompanyId As Integer
+        End Structure
+
         Public Structure ReceiptRecord
             Public Id As Integer
             Public Name As String

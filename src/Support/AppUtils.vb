@@ -1,0 +1,85 @@
+Imports Support
+
+Namespace Global.BelriRia
+''' <summary>
+''' Helpers that the customer window's pieces call by name: key handling, text checks, the combo
+''' box of customer groups and the window's settings.
+''' </summary>
+Friend Module AppUtils
+    ''' <summary>
+    ''' The caption of the program's message boxes: the program's name.
+    ''' </summary>
+    Friend ReadOnly Msg As String = Application.ProductName
+    ''' <summary>
+    ''' True in the edition whose windows float with their own border; otherwise a window fills
+    ''' its container.
+    ''' </summary>
+    Friend VersionBooks As Boolean
+    ''' <summary>
+    ''' The font of the item texts; a window lets it go when it loads.
+    ''' </summary>
+    Friend ItemTextFont As Font = SystemFonts.DefaultFont
+
+    ''' <summary>
+    ''' How an address's parts are separated: WithComma keeps them on one line.
+    ''' </summary>
+    Friend Enum enmAddSeparatorType
+        WithComma
+    End Enum
+
+    ''' <summary>
+    ''' The text made safe inside a quoted SQL literal: each quote is doubled.
+    ''' </summary>
+    Friend Function AddSlashes(ByVal text As String) As String
+        Return text.Replace("'", "''")
+    End Function
+
+    Friend Sub ChangeKeyPressEventArguments(ByVal e As KeyPressEventArgs, ByVal handled As Boolean)
+        e.Handled = handled
+    End Sub
+
+    Friend Sub ChangeKeyEventArguments(ByVal e As KeyEventArgs, ByVal handled As Boolean)
+        e.Handled = handled
+    End Sub
+
+    ''' <summary>
+    ''' True when the box holds nothing but blanks.
+    ''' </summary>
+    Friend Function IsTextBoxEmpty(ByVal box As TextBox) As Boolean
+        Return box.Text.Trim().Length = 0
+    End Function
+
+    ''' <summary>
+    ''' The user-facing text of the named item (the kind names the item's control type).
+    ''' </summary>
+    Friend Function ItemText(ByVal name As String, ByVal kind As String) As String
+        Return LocRM.GetString(name)
+    End Function
+
+    ''' <summary>
+    ''' Frees the memory that a closed window leaves behind.
+    ''' </summary>
+    Friend Sub ClearMemory(ByVal window As Form)
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the combo box again from the table: display field, then key field.
+    ''' </summary>
+    Friend Sub Re_LoadComboBox(ByVal data As clsComboBoxData, ByVal combo As ComboBox, ByVal table As String, ByVal fieldName As String, ByVal keyField As String)
+        data.PopulateComboBox(combo, table, fieldName, keyField)
+    End Sub
+
+    ''' <summary>
+    ''' Selects the combo box item whose row matches the criteria (a filter such as "ID=42"),
+    ''' showing that row's value of the named field; with no match the selection stays.
+    ''' </summary>
+    Friend Sub FindRecordByComboBox(ByVal data As clsComboBoxData, ByVal combo As ComboBox, ByVal criteria As String, ByVal fieldName As String)
+        Dim table As DataTable = TryCast(combo.DataSource, DataTable)
+        If table Is Nothing Then Exit Sub
+        Dim rows() As DataRow = table.Select(criteria)
+        If rows.Length > 0 Then combo.Text = CStr(rows(0)(fieldName))
+    End Sub
+End Module
+End Namespace
