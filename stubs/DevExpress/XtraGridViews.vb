@@ -558,7 +558,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                     dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
                 Next
                 ApplyOptions(t)
-                t.RowCount = RowCount
+                ' A table without columns holds no rows (Mono refuses them), so with every column hidden none are shown.
+                t.RowCount = If(t.Columns.Count > 0, RowCount, 0)
                 If IsValidRowHandle(_focused) AndAlso t.Columns.Count > 0 Then MoveCurrentRow(t, _focused)
                 Dim footer = FooterText()
                 GridControl.Footer.Text = footer
