@@ -471,7 +471,7 @@ Public Class PrintSlipReport
             txtCash.Text = "" & Format(AppFlags.CashAmount, StringTable2.GetString(9062))
             txtChange.Text = "" & Format(AppFlags.ChangeAmount, StringTable2.GetString(9062))
         End With
-        lblFooterBill1.Text = RecordStore.Defaults.FooterText
+        lblFooterBill1.Text = RecordStore.Product.FooterText
     End Sub
 
     Private Sub ActiveReport_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
@@ -487,7 +487,7 @@ Public Class PrintSlipReport
             .PaperWidth = CmToInch(Support.ConstantTable.ReadSingle(163424))
             ' Only two offsets of PaperSizeOption set a height. Any other value keeps the designer
             ' height.
-            Select Case RecordStore.Defaults.PaperSizeOption - Support.ConstantTable.ReadInt32(163428)
+            Select Case RecordStore.Product.PaperSizeOption - Support.ConstantTable.ReadInt32(163428)
                 Case 0
                     .PaperHeight = CmToInch(Support.ConstantTable.ReadSingle(163432))
                 Case 1
@@ -515,8 +515,8 @@ Public Class PrintSlipReport
     Private Sub PageHeader_BeforePrint(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.BeforePrint
         ' Header texts are read on each page header, so a change to the defaults shows on the next
         ' page.
-        lblHeaderBill1.Text = RecordStore.Defaults.HeaderText1
-        lblHeaderBill2.Text = RecordStore.Defaults.HeaderText2
+        lblHeaderBill1.Text = RecordStore.Product.HeaderText1
+        lblHeaderBill2.Text = RecordStore.Product.HeaderText2
         lblDateTime.Text = StringTable2.GetString(315026) & FormatDateTime(frmCashDetail.DatePicker.Value, CType(Support.ConstantTable.ReadInt32(163440), DateFormat)) & StringTable2.GetString(40113) & FormatDateTime(frmCashDetail.TimePicker.Value, CType(Support.ConstantTable.ReadInt32(163444), DateFormat))
         lblInvoiceID.Text = StringTable2.GetString(20966) & frmCashDetail.InvoiceTextBox.Text
     End Sub

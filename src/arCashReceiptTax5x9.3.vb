@@ -41,7 +41,7 @@ Partial Public Class arCashReceiptTax5x9
             ProtectedSelfHolder040.Apply(txtFee, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm.txtFee)), StringTable2.GetString(9062)))
             ProtectedSelfHolder040.Apply(txtDiscount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm.txtDiscount)), StringTable2.GetString(9062)))
             ' ReceiptMode decides whether the discount is taken off the net amount.
-            blnResult = RecordStore.Defaults.ReceiptMode = ResourceReader.ReadInt32(149912)
+            blnResult = RecordStore.Product.ReceiptMode = ResourceReader.ReadInt32(149912)
             If blnResult Then
                 ' The net amount reads tax, fee and discount back from the report fields set
                 ' above, so those must be filled first. Example: 100 - 10 - 5 - 2 = 83.
@@ -75,13 +75,13 @@ Partial Public Class arCashReceiptTax5x9
             Else
                 ProtectedSelfHolder040.Apply(txtComment, "")
             End If
-            blnResult = RecordStore.Defaults.ShowBookPage
+            blnResult = RecordStore.Product.ShowBookPage
             If blnResult Then
                 ' The book page is filled only when the lookup on its tag succeeds. Its
                 ' visibility then comes from a different stored flag in each branch.
-                blnCheck = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.BookPageTag))
+                blnCheck = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.BookPageTag))
                 If blnCheck Then
-                    InstanceHolder113.Apply(txtBookPage, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.BookPageTag)))
+                    InstanceHolder113.Apply(txtBookPage, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.BookPageTag)))
                     Holder009.Apply(txtBookPage, ResourceReader.ReadInt32(149932) <> 0)
                 Else
                     Holder009.Apply(txtBookPage, ResourceReader.ReadInt32(149936) <> 0)
@@ -89,7 +89,7 @@ Partial Public Class arCashReceiptTax5x9
             Else
                 Holder009.Apply(txtBookPage, ResourceReader.ReadInt32(149940) <> 0)
             End If
-            blnCheck = RecordStore.Defaults.ShowTransNumber
+            blnCheck = RecordStore.Product.ShowTransNumber
             If blnCheck Then
                 ' The transaction number is formatted and its font is set only when
                 ' ShowTransNumber is on.

@@ -96,8 +96,8 @@ Partial Public Class arCashReceiptTaxA4
                 If RecordStore.Product.ShowTaxId Then
                     ' A blank tax id leaves the label as designed, even when showing it is
                     ' enabled.
-                    If Trim(RecordStore.Product.TaxId) <> "" Then
-                        Me.lblTaxId.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxId & StringTable2.GetString(24774)
+                    If Trim(RecordStore.Product.TaxNumber) <> "" Then
+                        Me.lblTaxId.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
                         Me.lblTaxId.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153720))
                     End If
                 End If

@@ -24,7 +24,7 @@ Partial Public Class arCashReceiptTaxA4
         Dim parts As String()
         ' This result decides the logo branch only. flag is overwritten by the phone test and
         ' again by the city test, so read it here and nowhere later.
-        Dim flag As Boolean = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.Mode))
+        Dim flag As Boolean = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.Mode))
         Dim cond As Boolean
 
         ' Logo
@@ -33,12 +33,12 @@ Partial Public Class arCashReceiptTaxA4
             ' paths go on to reset them through InstanceHolder126.
             cond = BoolConverter.Invoke(ReportContext.ActiveDocument.Settings.ShowLogo)
             If cond Then
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.Mode)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.Mode)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(153872) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
                 ' This is the same test as in the outer If, but with the string from
-                ' StringTable2 in place of RecordStore.Defaults.Mode.
+                ' StringTable2 in place of RecordStore.Product.Mode.
                 cond = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If cond Then
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(153876) <> 0)
@@ -72,55 +72,55 @@ Partial Public Class arCashReceiptTaxA4
         End If
 
         ' Company name and tax number
-        cond = If(SlotHolder106.Execute(RecordStore.Defaults.TaxNumber, "", ResourceReader.ReadInt32(153924) <> 0) = ResourceReader.ReadInt32(153928), 1, 0) = ResourceReader.ReadInt32(153932)
+        cond = If(SlotHolder106.Execute(RecordStore.Product.TaxNumber, "", ResourceReader.ReadInt32(153924) <> 0) = ResourceReader.ReadInt32(153928), 1, 0) = ResourceReader.ReadInt32(153932)
         If cond Then
             Dim box As DataDynamics.ActiveReports.TextBox = txtCompany
             ' The array size and every slot index come from ResourceReader. They must agree,
             ' or an index lands outside the array and the assignment throws.
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(153936))
             parts(ResourceReader.ReadInt32(153940)) = ""
-            parts(ResourceReader.ReadInt32(153944)) = SelfHolder042.Execute(RecordStore.Defaults.CompanyName)
+            parts(ResourceReader.ReadInt32(153944)) = SelfHolder042.Execute(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(153948)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(153952)) = RecordStore.Defaults.TaxNumber
+            parts(ResourceReader.ReadInt32(153952)) = RecordStore.Product.TaxNumber
             parts(ResourceReader.ReadInt32(153956)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(box, SharedHolder031.Execute(parts))
         Else
-            ProtectedSelfHolder040.Invoke(txtCompany, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Defaults.CompanyName)))
+            ProtectedSelfHolder040.Invoke(txtCompany, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Product.CompanyName)))
         End If
 
         ' Phone and fax
         phoneText = String.Empty
         ' ShowDetails chooses which pair of phone and fax captions is used. The branch logic
         ' is the same in both arms.
-        cond = If(RecordStore.Defaults.ShowDetails, 1, 0) = ResourceReader.ReadInt32(153960)
+        cond = If(RecordStore.Product.ShowDetails, 1, 0) = ResourceReader.ReadInt32(153960)
         If cond Then
             ' VB And does not short-circuit, so SlotHolder106 runs for both Phone and Fax even
             ' when the first test already fails.
-            flag = If(SlotHolder106.Execute(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(153964) <> 0) = ResourceReader.ReadInt32(153968), 1, 0) = ResourceReader.ReadInt32(153972) And If(SlotHolder106.Execute(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(153976) <> 0) = ResourceReader.ReadInt32(153980), 1, 0) = ResourceReader.ReadInt32(153984)
+            flag = If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(153964) <> 0) = ResourceReader.ReadInt32(153968), 1, 0) = ResourceReader.ReadInt32(153972) And If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(153976) <> 0) = ResourceReader.ReadInt32(153980), 1, 0) = ResourceReader.ReadInt32(153984)
             If flag Then
-                phoneText = SharedHolder138.Execute(StringTable2.GetString(295710), RecordStore.Defaults.Phone, StringTable2.GetString(295725), RecordStore.Defaults.Fax)
+                phoneText = SharedHolder138.Execute(StringTable2.GetString(295710), RecordStore.Product.Phone, StringTable2.GetString(295725), RecordStore.Product.Fax)
             Else
-                cond = If(SlotHolder106.Execute(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(153988) <> 0) = ResourceReader.ReadInt32(153992), 1, 0) = ResourceReader.ReadInt32(153996) And SlotHolder106.Execute(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(154000) <> 0) = ResourceReader.ReadInt32(154004)
+                cond = If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(153988) <> 0) = ResourceReader.ReadInt32(153992), 1, 0) = ResourceReader.ReadInt32(153996) And SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(154000) <> 0) = ResourceReader.ReadInt32(154004)
                 If cond Then
-                    phoneText = DayHolder.Execute(StringTable2.GetString(295710), RecordStore.Defaults.Phone)
+                    phoneText = DayHolder.Execute(StringTable2.GetString(295710), RecordStore.Product.Phone)
                 Else
                     ' If none of the three tests holds, phoneText stays String.Empty. The
                     ' address line then still gets its separator followed by an empty segment.
-                    cond = SlotHolder106.Execute(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(154008) <> 0) = ResourceReader.ReadInt32(154012) And If(SlotHolder106.Execute(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(154016) <> 0) = ResourceReader.ReadInt32(154020), 1, 0) = ResourceReader.ReadInt32(154024)
-                    If cond Then phoneText = DayHolder.Execute(StringTable2.GetString(295746), RecordStore.Defaults.Fax)
+                    cond = SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(154008) <> 0) = ResourceReader.ReadInt32(154012) And If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(154016) <> 0) = ResourceReader.ReadInt32(154020), 1, 0) = ResourceReader.ReadInt32(154024)
+                    If cond Then phoneText = DayHolder.Execute(StringTable2.GetString(295746), RecordStore.Product.Fax)
                 End If
             End If
         Else
-            cond = If(SlotHolder106.Execute(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(154028) <> 0) = ResourceReader.ReadInt32(154032), 1, 0) = ResourceReader.ReadInt32(154036) And If(SlotHolder106.Execute(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(154040) <> 0) = ResourceReader.ReadInt32(154044), 1, 0) = ResourceReader.ReadInt32(154048)
+            cond = If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(154028) <> 0) = ResourceReader.ReadInt32(154032), 1, 0) = ResourceReader.ReadInt32(154036) And If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(154040) <> 0) = ResourceReader.ReadInt32(154044), 1, 0) = ResourceReader.ReadInt32(154048)
             If cond Then
-                phoneText = SharedHolder138.Execute(StringTable2.GetString(295765), RecordStore.Defaults.Phone, StringTable2.GetString(295780), RecordStore.Defaults.Fax)
+                phoneText = SharedHolder138.Execute(StringTable2.GetString(295765), RecordStore.Product.Phone, StringTable2.GetString(295780), RecordStore.Product.Fax)
             Else
-                cond = If(SlotHolder106.Execute(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(154052) <> 0) = ResourceReader.ReadInt32(154056), 1, 0) = ResourceReader.ReadInt32(154060) And SlotHolder106.Execute(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(154064) <> 0) = ResourceReader.ReadInt32(154068)
+                cond = If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(154052) <> 0) = ResourceReader.ReadInt32(154056), 1, 0) = ResourceReader.ReadInt32(154060) And SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(154064) <> 0) = ResourceReader.ReadInt32(154068)
                 If cond Then
-                    phoneText = DayHolder.Execute(StringTable2.GetString(295765), RecordStore.Defaults.Phone)
+                    phoneText = DayHolder.Execute(StringTable2.GetString(295765), RecordStore.Product.Phone)
                 Else
-                    cond = SlotHolder106.Execute(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(154072) <> 0) = ResourceReader.ReadInt32(154076) And If(SlotHolder106.Execute(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(154080) <> 0) = ResourceReader.ReadInt32(154084), 1, 0) = ResourceReader.ReadInt32(154088)
-                    If cond Then phoneText = DayHolder.Execute(StringTable2.GetString(295797), RecordStore.Defaults.Fax)
+                    cond = SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(154072) <> 0) = ResourceReader.ReadInt32(154076) And If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(154080) <> 0) = ResourceReader.ReadInt32(154084), 1, 0) = ResourceReader.ReadInt32(154088)
+                    If cond Then phoneText = DayHolder.Execute(StringTable2.GetString(295797), RecordStore.Product.Fax)
                 End If
             End If
         End If
@@ -129,40 +129,40 @@ Partial Public Class arCashReceiptTaxA4
         contactText = String.Empty
         ' This has the same three-way shape as the phone and fax block. If no test holds,
         ' contactText stays String.Empty.
-        cond = If(SlotHolder106.Execute(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(154092) <> 0) = ResourceReader.ReadInt32(154096), 1, 0) = ResourceReader.ReadInt32(154100) And If(SlotHolder106.Execute(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(154104) <> 0) = ResourceReader.ReadInt32(154108), 1, 0) = ResourceReader.ReadInt32(154112)
+        cond = If(SlotHolder106.Execute(RecordStore.Product.Email, "", ResourceReader.ReadInt32(154092) <> 0) = ResourceReader.ReadInt32(154096), 1, 0) = ResourceReader.ReadInt32(154100) And If(SlotHolder106.Execute(RecordStore.Product.Website, "", ResourceReader.ReadInt32(154104) <> 0) = ResourceReader.ReadInt32(154108), 1, 0) = ResourceReader.ReadInt32(154112)
         If cond Then
             ' Email and Website are joined with the string 130359, the same separator later
             ' used to attach contactText to the address.
-            contactText = SharedHolder138.Execute("", RecordStore.Defaults.Email, StringTable2.GetString(130359), RecordStore.Defaults.Website)
+            contactText = SharedHolder138.Execute("", RecordStore.Product.Email, StringTable2.GetString(130359), RecordStore.Product.Website)
         Else
-            cond = If(SlotHolder106.Execute(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(154116) <> 0) = ResourceReader.ReadInt32(154120), 1, 0) = ResourceReader.ReadInt32(154124) And SlotHolder106.Execute(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(154128) <> 0) = ResourceReader.ReadInt32(154132)
+            cond = If(SlotHolder106.Execute(RecordStore.Product.Email, "", ResourceReader.ReadInt32(154116) <> 0) = ResourceReader.ReadInt32(154120), 1, 0) = ResourceReader.ReadInt32(154124) And SlotHolder106.Execute(RecordStore.Product.Website, "", ResourceReader.ReadInt32(154128) <> 0) = ResourceReader.ReadInt32(154132)
             If cond Then
-                contactText = DayHolder.Execute("", RecordStore.Defaults.Email)
+                contactText = DayHolder.Execute("", RecordStore.Product.Email)
             Else
-                cond = SlotHolder106.Execute(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(154136) <> 0) = ResourceReader.ReadInt32(154140) And If(SlotHolder106.Execute(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(154144) <> 0) = ResourceReader.ReadInt32(154148), 1, 0) = ResourceReader.ReadInt32(154152)
-                If cond Then contactText = DayHolder.Execute("", RecordStore.Defaults.Website)
+                cond = SlotHolder106.Execute(RecordStore.Product.Email, "", ResourceReader.ReadInt32(154136) <> 0) = ResourceReader.ReadInt32(154140) And If(SlotHolder106.Execute(RecordStore.Product.Website, "", ResourceReader.ReadInt32(154144) <> 0) = ResourceReader.ReadInt32(154148), 1, 0) = ResourceReader.ReadInt32(154152)
+                If cond Then contactText = DayHolder.Execute("", RecordStore.Product.Website)
             End If
         End If
 
         ' Address
-        cond = If(RecordStore.Defaults.ShowDetails, 1, 0) = ResourceReader.ReadInt32(154156)
+        cond = If(RecordStore.Product.ShowDetails, 1, 0) = ResourceReader.ReadInt32(154156)
         If cond Then
             ' flag is reused here for the city test. Its result picks between two sets of
             ' separator strings for the address parts.
-            flag = SlotHolder106.Execute(SelfHolder042.Execute(RecordStore.Defaults.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(154160) <> 0) = ResourceReader.ReadInt32(154164)
+            flag = SlotHolder106.Execute(SelfHolder042.Execute(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(154160) <> 0) = ResourceReader.ReadInt32(154164)
             If flag Then
                 Dim box As DataDynamics.ActiveReports.TextBox = txtAddress
                 ' phoneText must already be built at this point, because it fills the last
                 ' slot of the address parts.
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(154168))
                 parts(ResourceReader.ReadInt32(154172)) = ""
-                parts(ResourceReader.ReadInt32(154176)) = RecordStore.Defaults.Street
+                parts(ResourceReader.ReadInt32(154176)) = RecordStore.Product.Street
                 parts(ResourceReader.ReadInt32(154180)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(154184)) = SelfHolder042.Execute(RecordStore.Defaults.PostalCode)
+                parts(ResourceReader.ReadInt32(154184)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(154188)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(154192)) = SelfHolder042.Execute(RecordStore.Defaults.City)
+                parts(ResourceReader.ReadInt32(154192)) = SelfHolder042.Execute(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(154196)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(154200)) = SelfHolder042.Execute(RecordStore.Defaults.Region)
+                parts(ResourceReader.ReadInt32(154200)) = SelfHolder042.Execute(RecordStore.Product.Region)
                 parts(ResourceReader.ReadInt32(154204)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(154208)) = phoneText
                 ProtectedSelfHolder040.Invoke(box, SharedHolder031.Execute(parts))
@@ -172,13 +172,13 @@ Partial Public Class arCashReceiptTaxA4
                 ' SelfHolder042 and different separators are used.
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(154212))
                 parts(ResourceReader.ReadInt32(154216)) = ""
-                parts(ResourceReader.ReadInt32(154220)) = SelfHolder042.Execute(RecordStore.Defaults.Street)
+                parts(ResourceReader.ReadInt32(154220)) = SelfHolder042.Execute(RecordStore.Product.Street)
                 parts(ResourceReader.ReadInt32(154224)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(154228)) = SelfHolder042.Execute(RecordStore.Defaults.PostalCode)
+                parts(ResourceReader.ReadInt32(154228)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(154232)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(154236)) = SelfHolder042.Execute(RecordStore.Defaults.City)
+                parts(ResourceReader.ReadInt32(154236)) = SelfHolder042.Execute(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(154240)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(154244)) = SelfHolder042.Execute(RecordStore.Defaults.Region)
+                parts(ResourceReader.ReadInt32(154244)) = SelfHolder042.Execute(RecordStore.Product.Region)
                 parts(ResourceReader.ReadInt32(154248)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(154252)) = phoneText
                 ProtectedSelfHolder040.Invoke(box, SharedHolder031.Execute(parts))
@@ -189,13 +189,13 @@ Partial Public Class arCashReceiptTaxA4
             ' 69588.
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(154256))
             parts(ResourceReader.ReadInt32(154260)) = ""
-            parts(ResourceReader.ReadInt32(154264)) = RecordStore.Defaults.Street
+            parts(ResourceReader.ReadInt32(154264)) = RecordStore.Product.Street
             parts(ResourceReader.ReadInt32(154268)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(154272)) = SelfHolder042.Execute(RecordStore.Defaults.PostalCode)
+            parts(ResourceReader.ReadInt32(154272)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
             parts(ResourceReader.ReadInt32(154276)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(154280)) = SelfHolder042.Execute(RecordStore.Defaults.City)
+            parts(ResourceReader.ReadInt32(154280)) = SelfHolder042.Execute(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(154284)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(154288)) = SelfHolder042.Execute(RecordStore.Defaults.Region)
+            parts(ResourceReader.ReadInt32(154288)) = SelfHolder042.Execute(RecordStore.Product.Region)
             parts(ResourceReader.ReadInt32(154292)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(154296)) = phoneText
             ProtectedSelfHolder040.Invoke(box, SharedHolder031.Execute(parts))
@@ -204,11 +204,11 @@ Partial Public Class arCashReceiptTaxA4
         ' This must run after txtAddress has been set, because it reads the current address
         ' text back and appends contactText to it. Or evaluates both tests, and the append
         ' happens when either one holds.
-        cond = If(SlotHolder106.Execute(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(154300) <> 0) = ResourceReader.ReadInt32(154304), 1, 0) = ResourceReader.ReadInt32(154308) Or If(SlotHolder106.Execute(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(154312) <> 0) = ResourceReader.ReadInt32(154316), 1, 0) = ResourceReader.ReadInt32(154320)
+        cond = If(SlotHolder106.Execute(RecordStore.Product.Email, "", ResourceReader.ReadInt32(154300) <> 0) = ResourceReader.ReadInt32(154304), 1, 0) = ResourceReader.ReadInt32(154308) Or If(SlotHolder106.Execute(RecordStore.Product.Website, "", ResourceReader.ReadInt32(154312) <> 0) = ResourceReader.ReadInt32(154316), 1, 0) = ResourceReader.ReadInt32(154320)
         If cond Then ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Execute(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), contactText))
         ' The registry line is rewritten on every run, even when the logo branch above left
         ' txtRegistry's other settings unchanged.
-        ProtectedSelfHolder040.Invoke(txtRegistry, DayHolder.Execute("", RecordStore.Defaults.RegistryNote))
+        ProtectedSelfHolder040.Invoke(txtRegistry, DayHolder.Execute("", RecordStore.Product.RegistryNote))
 
         ' Document number and date
         ProtectedSelfHolder040.Invoke(DocumentNumber, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.Current.DocumentNumber)))

@@ -37,7 +37,7 @@ Partial Public Class arCashReceiptTaxA5
 			TextSetter.Invoke(lblCurrency, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(cashForm.txtCurrency), StringTable2.GetString(10647)))
 			ProtectedSelfHolder040.Invoke(txtTaxAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(cashForm.txtTaxAmount)), StringTable2.GetString(9062)))
 			ProtectedSelfHolder040.Invoke(txtOtherTaxAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(cashForm.txtOtherTax)), StringTable2.GetString(9062)))
-			f = RecordStore.Defaults.DiscountMode = ResourceReader.ReadInt32(157180)
+			f = RecordStore.Product.DiscountMode = ResourceReader.ReadInt32(157180)
 			If f Then
 				' The balance reads back the discount and tax boxes set just above, so those lines
 				' must run first. Example: net 1000, discount 50, tax 100, other tax 20 gives 830
@@ -71,14 +71,14 @@ Partial Public Class arCashReceiptTaxA5
 			Else
 				ProtectedSelfHolder040.Invoke(txtRemarks, "")
 			End If
-			f = RecordStore.Defaults.ShowLogo
+			f = RecordStore.Product.ShowLogo
 			If f Then
 				' The logo path joins DatabaseModule.MessageText with the configured file name.
 				' The picture is loaded only when the check on that path passes, and the control
 				' is set either way.
-				g = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile))
+				g = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
 				If g Then
-					InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
+					InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
 					Holder009.Invoke(picLogo, ResourceReader.ReadInt32(157200) <> 0)
 				Else
 					Holder009.Invoke(picLogo, ResourceReader.ReadInt32(157204) <> 0)
@@ -86,11 +86,11 @@ Partial Public Class arCashReceiptTaxA5
 			Else
 				Holder009.Invoke(picLogo, ResourceReader.ReadInt32(157208) <> 0)
 			End If
-			g = RecordStore.Defaults.ShowStamp
+			g = RecordStore.Product.ShowStamp
 			If g Then
-				f = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.StampFile))
+				f = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.StampFile))
 				If f Then
-					InstanceHolder113.Invoke(picStamp, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.StampFile)))
+					InstanceHolder113.Invoke(picStamp, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.StampFile)))
 					Holder009.Invoke(picStamp, ResourceReader.ReadInt32(157212) <> 0)
 				Else
 					Holder009.Invoke(picStamp, ResourceReader.ReadInt32(157216) <> 0)
@@ -98,7 +98,7 @@ Partial Public Class arCashReceiptTaxA5
 			Else
 				Holder009.Invoke(picStamp, ResourceReader.ReadInt32(157220) <> 0)
 			End If
-			g = RecordStore.Defaults.ShowDate
+			g = RecordStore.Product.ShowDate
 			If g Then
 				' The date label is left as designed unless the date option is on.
 				TextSetter.Invoke(lblDate, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.CashDetail.dtpDate), StringTable2.GetString(22572)))
@@ -110,7 +110,7 @@ Partial Public Class arCashReceiptTaxA5
 		' above.
 		TextSetter.Invoke(lblPaidBy, InstanceHolder095.Execute(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.CashDetail.txtPaidBy), StringTable2.GetString(10647)))
 		' This replaces any notes value set above, so the configured receipt note always wins.
-		ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Defaults.ReceiptNote)))
+		ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Product.ReceiptNote)))
 		g = ReceiptHolder.Invoke(ReportContext.ActiveDocument.CashDetail.cboPaymentType) > ResourceReader.ReadInt32(157228)
 		' Only the text depends on the payment-type check; the next call is applied to the label
 		' every time.

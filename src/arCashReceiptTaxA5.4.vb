@@ -49,7 +49,7 @@ Partial Public Class arCashReceiptTaxA5
         ' The existence test here and the image load below use the same joined path of MessageText
         ' and ArchivoLogo. If the path rule changes, change both, or the picture may try to load a
         ' file that was never checked.
-        Dim blnExiste As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.ArchivoLogo))
+        Dim blnExiste As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim blnCondicion As Boolean
 
         ' The image is picked in this order: the product logo when it exists and the show-logo box
@@ -58,7 +58,7 @@ Partial Public Class arCashReceiptTaxA5
         If blnExiste Then
             blnCondicion = BoolConverter.Apply(ReportContext.ActiveDocument.frmConfiguracion.chkMostrarLogo)
             If blnCondicion Then
-                InstanceHolder113.Apply(picture01, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.ArchivoLogo)))
+                InstanceHolder113.Apply(picture01, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picture01, ResourceReader.ReadInt32(157352) <> 0)
                 AssetHolder2.Apply(picture01)
             Else
@@ -99,19 +99,19 @@ Partial Public Class arCashReceiptTaxA5
 
         ' With a tax number, the company line becomes the name, a fixed text, the number and a
         ' closing text. Otherwise it is the name alone.
-        blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.NumeroFiscal, "", ResourceReader.ReadInt32(157404) <> 0) = ResourceReader.ReadInt32(157408), 1, 0) = ResourceReader.ReadInt32(157412)
+        blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.TaxNumber, "", ResourceReader.ReadInt32(157404) <> 0) = ResourceReader.ReadInt32(157408), 1, 0) = ResourceReader.ReadInt32(157412)
         If blnCondicion Then
             ' The array size and every index come from stored numbers. Each index must be below
             ' the stored size, or the assignment throws IndexOutOfRangeException.
             arrPartes = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(157416))
             arrPartes(ResourceReader.ReadInt32(157420)) = ""
-            arrPartes(ResourceReader.ReadInt32(157424)) = SelfHolder042.Invoke(RecordStore.Product.NombreEmpresa)
+            arrPartes(ResourceReader.ReadInt32(157424)) = SelfHolder042.Invoke(RecordStore.Product.CompanyName)
             arrPartes(ResourceReader.ReadInt32(157428)) = StringTable2.GetString(344)
-            arrPartes(ResourceReader.ReadInt32(157432)) = RecordStore.Product.NumeroFiscal
+            arrPartes(ResourceReader.ReadInt32(157432)) = RecordStore.Product.TaxNumber
             arrPartes(ResourceReader.ReadInt32(157436)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Apply(txtEmpresa, SharedHolder031.Invoke(arrPartes))
         Else
-            ProtectedSelfHolder040.Apply(txtEmpresa, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Product.NombreEmpresa)))
+            ProtectedSelfHolder040.Apply(txtEmpresa, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Product.CompanyName)))
         End If
 
         ' The empty start matters. When none of the phone/fax tests below match, the address block
@@ -123,18 +123,18 @@ Partial Public Class arCashReceiptTaxA5
         If blnCondicion Then
             ' The tests run in order and the first match wins: phone plus fax, then phone only,
             ' then fax only. "And" here evaluates both operands every time.
-            blnExiste = If(SlotHolder106.Invoke(RecordStore.Product.Telefono, "", ResourceReader.ReadInt32(157444) <> 0) = ResourceReader.ReadInt32(157448), 1, 0) = ResourceReader.ReadInt32(157452) And _
+            blnExiste = If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(157444) <> 0) = ResourceReader.ReadInt32(157448), 1, 0) = ResourceReader.ReadInt32(157452) And _
                 If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(157456) <> 0) = ResourceReader.ReadInt32(157460), 1, 0) = ResourceReader.ReadInt32(157464)
             If blnExiste Then
                 ' This combined form takes both numbers, each preceded by its own caption.
-                strContacto = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Product.Telefono, StringTable2.GetString(295725), RecordStore.Product.Fax)
+                strContacto = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Product.Phone, StringTable2.GetString(295725), RecordStore.Product.Fax)
             Else
-                blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.Telefono, "", ResourceReader.ReadInt32(157468) <> 0) = ResourceReader.ReadInt32(157472), 1, 0) = ResourceReader.ReadInt32(157476) And _
+                blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(157468) <> 0) = ResourceReader.ReadInt32(157472), 1, 0) = ResourceReader.ReadInt32(157476) And _
                     SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(157480) <> 0) = ResourceReader.ReadInt32(157484)
                 If blnCondicion Then
-                    strContacto = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Product.Telefono)
+                    strContacto = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Product.Phone)
                 Else
-                    blnCondicion = SlotHolder106.Invoke(RecordStore.Product.Telefono, "", ResourceReader.ReadInt32(157488) <> 0) = ResourceReader.ReadInt32(157492) And _
+                    blnCondicion = SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(157488) <> 0) = ResourceReader.ReadInt32(157492) And _
                         If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(157496) <> 0) = ResourceReader.ReadInt32(157500), 1, 0) = ResourceReader.ReadInt32(157504)
                     ' When this last test also fails, strContacto stays empty.
                     If blnCondicion Then strContacto = DayHolder.Invoke(StringTable2.GetString(295746), RecordStore.Product.Fax)
@@ -142,17 +142,17 @@ Partial Public Class arCashReceiptTaxA5
             End If
         Else
             ' Same tests as the branch above, but with the other set of captions.
-            blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.Telefono, "", ResourceReader.ReadInt32(157508) <> 0) = ResourceReader.ReadInt32(157512), 1, 0) = ResourceReader.ReadInt32(157516) And _
+            blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(157508) <> 0) = ResourceReader.ReadInt32(157512), 1, 0) = ResourceReader.ReadInt32(157516) And _
                 If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(157520) <> 0) = ResourceReader.ReadInt32(157524), 1, 0) = ResourceReader.ReadInt32(157528)
             If blnCondicion Then
-                strContacto = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Product.Telefono, StringTable2.GetString(295780), RecordStore.Product.Fax)
+                strContacto = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone, StringTable2.GetString(295780), RecordStore.Product.Fax)
             Else
-                blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.Telefono, "", ResourceReader.ReadInt32(157532) <> 0) = ResourceReader.ReadInt32(157536), 1, 0) = ResourceReader.ReadInt32(157540) And _
+                blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(157532) <> 0) = ResourceReader.ReadInt32(157536), 1, 0) = ResourceReader.ReadInt32(157540) And _
                     SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(157544) <> 0) = ResourceReader.ReadInt32(157548)
                 If blnCondicion Then
-                    strContacto = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Product.Telefono)
+                    strContacto = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone)
                 Else
-                    blnCondicion = SlotHolder106.Invoke(RecordStore.Product.Telefono, "", ResourceReader.ReadInt32(157552) <> 0) = ResourceReader.ReadInt32(157556) And _
+                    blnCondicion = SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(157552) <> 0) = ResourceReader.ReadInt32(157556) And _
                         If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(157560) <> 0) = ResourceReader.ReadInt32(157564), 1, 0) = ResourceReader.ReadInt32(157568)
                     If blnCondicion Then strContacto = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Product.Fax)
                 End If
@@ -166,18 +166,18 @@ Partial Public Class arCashReceiptTaxA5
         If blnCondicion Then
             ' Poblacion is compared against a fixed text, which picks the separators placed
             ' between the address parts below.
-            blnExiste = SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.Poblacion), StringTable2.GetString(109006), ResourceReader.ReadInt32(157576) <> 0) = ResourceReader.ReadInt32(157580)
+            blnExiste = SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(157576) <> 0) = ResourceReader.ReadInt32(157580)
             If blnExiste Then
                 ' The order is address, postcode, town, province, then contact, with a separator
                 ' text between each. strContacto must already be built at this point, which is why
                 ' the contact logic runs first.
                 arrPartes = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(157584))
                 arrPartes(ResourceReader.ReadInt32(157588)) = ""
-                arrPartes(ResourceReader.ReadInt32(157592)) = RecordStore.Product.Direccion
+                arrPartes(ResourceReader.ReadInt32(157592)) = RecordStore.Product.Address
                 arrPartes(ResourceReader.ReadInt32(157596)) = StringTable2.GetString(69591)
-                arrPartes(ResourceReader.ReadInt32(157600)) = SelfHolder042.Invoke(RecordStore.Product.CodigoPostal)
+                arrPartes(ResourceReader.ReadInt32(157600)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
                 arrPartes(ResourceReader.ReadInt32(157604)) = StringTable2.GetString(69588)
-                arrPartes(ResourceReader.ReadInt32(157608)) = SelfHolder042.Invoke(RecordStore.Product.Poblacion)
+                arrPartes(ResourceReader.ReadInt32(157608)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 arrPartes(ResourceReader.ReadInt32(157612)) = StringTable2.GetString(69588)
                 arrPartes(ResourceReader.ReadInt32(157616)) = SelfHolder042.Invoke(RecordStore.Product.Provincia)
                 arrPartes(ResourceReader.ReadInt32(157620)) = StringTable2.GetString(130359)
@@ -188,11 +188,11 @@ Partial Public Class arCashReceiptTaxA5
                 ' after the postcode.
                 arrPartes = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(157628))
                 arrPartes(ResourceReader.ReadInt32(157632)) = ""
-                arrPartes(ResourceReader.ReadInt32(157636)) = SelfHolder042.Invoke(RecordStore.Product.Direccion)
+                arrPartes(ResourceReader.ReadInt32(157636)) = SelfHolder042.Invoke(RecordStore.Product.Address)
                 arrPartes(ResourceReader.ReadInt32(157640)) = StringTable2.GetString(69574)
-                arrPartes(ResourceReader.ReadInt32(157644)) = SelfHolder042.Invoke(RecordStore.Product.CodigoPostal)
+                arrPartes(ResourceReader.ReadInt32(157644)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
                 arrPartes(ResourceReader.ReadInt32(157648)) = StringTable2.GetString(69581)
-                arrPartes(ResourceReader.ReadInt32(157652)) = SelfHolder042.Invoke(RecordStore.Product.Poblacion)
+                arrPartes(ResourceReader.ReadInt32(157652)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 arrPartes(ResourceReader.ReadInt32(157656)) = StringTable2.GetString(69588)
                 arrPartes(ResourceReader.ReadInt32(157660)) = SelfHolder042.Invoke(RecordStore.Product.Provincia)
                 arrPartes(ResourceReader.ReadInt32(157664)) = StringTable2.GetString(130359)
@@ -203,11 +203,11 @@ Partial Public Class arCashReceiptTaxA5
             ' Same part order, with one separator text repeated between the first four parts.
             arrPartes = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(157672))
             arrPartes(ResourceReader.ReadInt32(157676)) = ""
-            arrPartes(ResourceReader.ReadInt32(157680)) = RecordStore.Product.Direccion
+            arrPartes(ResourceReader.ReadInt32(157680)) = RecordStore.Product.Address
             arrPartes(ResourceReader.ReadInt32(157684)) = StringTable2.GetString(69588)
-            arrPartes(ResourceReader.ReadInt32(157688)) = SelfHolder042.Invoke(RecordStore.Product.CodigoPostal)
+            arrPartes(ResourceReader.ReadInt32(157688)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
             arrPartes(ResourceReader.ReadInt32(157692)) = StringTable2.GetString(69588)
-            arrPartes(ResourceReader.ReadInt32(157696)) = SelfHolder042.Invoke(RecordStore.Product.Poblacion)
+            arrPartes(ResourceReader.ReadInt32(157696)) = SelfHolder042.Invoke(RecordStore.Product.City)
             arrPartes(ResourceReader.ReadInt32(157700)) = StringTable2.GetString(69588)
             arrPartes(ResourceReader.ReadInt32(157704)) = SelfHolder042.Invoke(RecordStore.Product.Provincia)
             arrPartes(ResourceReader.ReadInt32(157708)) = StringTable2.GetString(130359)
@@ -218,7 +218,7 @@ Partial Public Class arCashReceiptTaxA5
         ' If either the Email test or the Web test passes, the address text is rebuilt from its
         ' own current value. So this step must run after txtDireccion has been filled above.
         blnCondicion = If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(157716) <> 0) = ResourceReader.ReadInt32(157720), 1, 0) = ResourceReader.ReadInt32(157724) Or _
-            If(SlotHolder106.Invoke(RecordStore.Product.Web, "", ResourceReader.ReadInt32(157728) <> 0) = ResourceReader.ReadInt32(157732), 1, 0) = ResourceReader.ReadInt32(157736)
+            If(SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(157728) <> 0) = ResourceReader.ReadInt32(157732), 1, 0) = ResourceReader.ReadInt32(157736)
         If blnCondicion Then ProtectedSelfHolder040.Apply(txtDireccion, TextConverter.Apply(txtDireccion))
 
         ' The footer comes straight from the product record on every call.

@@ -66,8 +66,8 @@ Partial Public Class arPrintSlip2Inch
 
 
     Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
-        Me.lblHeaderBill1.Text = RecordStore.Defaults.HeaderLine1
-        Me.lblHeaderBill2.Text = RecordStore.Defaults.HeaderLine2
+        Me.lblHeaderBill1.Text = RecordStore.Product.HeaderLine1
+        Me.lblHeaderBill2.Text = RecordStore.Product.HeaderLine2
         Me.lblDateTime.Text = "" & FormatDateTime(frmCashDetail.dtpDate.Value, DateFormat.ShortDate) & "" & FormatDateTime(frmCashDetail.dtpTime.Value, DateFormat.LongTime)
         Me.lblInvoiceID.Text = "" & frmCashDetail.txtInvoiceID.Text
 
@@ -112,7 +112,7 @@ Partial Public Class arPrintSlip2Inch
             Me.txtChange.Text = "" & FormatNumber(AppFlags.ChangeAmount, 2)
         End With
 
-        Me.lblFooterBill1.Text = RecordStore.Defaults.BelriRiaware
+        Me.lblFooterBill1.Text = RecordStore.Product.BelriRiaware
 
     End Sub
 

@@ -7,7 +7,7 @@ Imports Support
 
 ''' <summary>
 ''' Cash-sale receipt for a narrow roll. The record count, item rows and header and footer values
-''' are read from frmCashDetail, RecordStore.Defaults and AppFlags while the report runs.
+''' are read from frmCashDetail, RecordStore.Product and AppFlags while the report runs.
 ''' </summary>
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Public Class arPrintSlip3InchFormal
@@ -553,26 +553,26 @@ Public Class arPrintSlip3InchFormal
             Me.txtCash.Text = "" & Format(AppFlags.CashAmount, "")
             Me.txtChange.Text = "" & Format(AppFlags.ChangeAmount, "")
         End With
-        Me.lblFooterBill1.Text = RecordStore.Defaults.FooterMessage
+        Me.lblFooterBill1.Text = RecordStore.Product.FooterMessage
     End Sub
 
     Private Sub PageHeader1_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
-        Me.lblHeaderBill1.Text = Trim(RecordStore.Defaults.CompanyName)
+        Me.lblHeaderBill1.Text = Trim(RecordStore.Product.CompanyName)
         Dim strAddress As String
         ' Address is trimmed only when ShowFullAddress is on and City is not blank; Area, City and
         ' Country are always trimmed.
-        If RecordStore.Defaults.ShowFullAddress Then
-            If Trim(RecordStore.Defaults.City) = "" Then
-                strAddress = "" & RecordStore.Defaults.Address & "" & Trim(RecordStore.Defaults.Area) & "" & Trim(RecordStore.Defaults.City) & "" & Trim(RecordStore.Defaults.Country)
+        If RecordStore.Product.ShowFullAddress Then
+            If Trim(RecordStore.Product.City) = "" Then
+                strAddress = "" & RecordStore.Product.Address & "" & Trim(RecordStore.Product.Area) & "" & Trim(RecordStore.Product.City) & "" & Trim(RecordStore.Product.Country)
             Else
-                strAddress = "" & Trim(RecordStore.Defaults.Address) & "" & Trim(RecordStore.Defaults.Area) & "" & Trim(RecordStore.Defaults.City) & "" & Trim(RecordStore.Defaults.Country)
+                strAddress = "" & Trim(RecordStore.Product.Address) & "" & Trim(RecordStore.Product.Area) & "" & Trim(RecordStore.Product.City) & "" & Trim(RecordStore.Product.Country)
             End If
         Else
-            strAddress = "" & RecordStore.Defaults.Address & "" & Trim(RecordStore.Defaults.Area) & "" & Trim(RecordStore.Defaults.City) & "" & Trim(RecordStore.Defaults.Country)
+            strAddress = "" & RecordStore.Product.Address & "" & Trim(RecordStore.Product.Area) & "" & Trim(RecordStore.Product.City) & "" & Trim(RecordStore.Product.Country)
         End If
         Me.lblHeaderBill2.Text = strAddress
-        Me.lblHeaderBill3.Text = "" & RecordStore.Defaults.Phone
-        Me.lblHeaderBill4.Text = RecordStore.Defaults.Website
+        Me.lblHeaderBill3.Text = "" & RecordStore.Product.Phone
+        Me.lblHeaderBill4.Text = RecordStore.Product.Website
         ' Date and time come from two separate pickers, the date in short form and the time in
         ' long form.
         Me.lblDateTime.Text = "" & FormatDateTime(frmCashDetail.dtpDate.Value, DateFormat.ShortDate) & "" & FormatDateTime(frmCashDetail.dtpTime.Value, DateFormat.LongTime)

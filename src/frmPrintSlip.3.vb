@@ -9,14 +9,14 @@ Partial Public Class frmPrintSlip
     Private Sub BuildPrintToolbar()
         ' Order matters: removing an item shifts later items down, so the next index counts from
         ' the already shortened list.
-        AxViewer1.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(86616))
-        AxViewer1.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(86620))
+        Viewer.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(86616))
+        Viewer.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(86620))
         Dim saveButton As ToolStripButton = New ToolStripButton(StringTable2.GetString(84775))
-        AxViewer1.Toolbar.ToolStrip.Items.Add(saveButton)
+        Viewer.Toolbar.ToolStrip.Items.Add(saveButton)
         ' Without the image file the button keeps its text and shows no icon.
         If File.Exists(DatabaseModule.MessageText & StringTable2.GetString(84804)) Then saveButton.Image = Image.FromFile(DatabaseModule.MessageText & StringTable2.GetString(84804))
         AddHandler saveButton.Click, AddressOf ExportReportToPdf
-        With AxViewer1
+        With Viewer
             .TableOfContents.Enabled = (ResourceReader.ReadInt32(86624) <> 0)
         End With
     End Sub
@@ -27,16 +27,16 @@ Partial Public Class frmPrintSlip
         AppFlags.DefaultPrinter = ResourceReader.ReadInt32(86628)
         Dim newReport As arCashReceiptTaxA4 = New arCashReceiptTaxA4()
         newReport.Run()
-        AxViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86632)
-        AxViewer1.Document = newReport.Document
+        Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86632)
+        Viewer.Document = newReport.Document
     End Sub
 
     Private Sub PreviewCashReceiptCopy(sender As Object, e As EventArgs)
         AppFlags.DefaultPrinter = ResourceReader.ReadInt32(86636)
         Dim newReport As arCashReceiptTaxA4 = New arCashReceiptTaxA4()
         newReport.Run()
-        AxViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86640)
-        AxViewer1.Document = newReport.Document
+        Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86640)
+        Viewer.Document = newReport.Document
     End Sub
 
     Private Sub ExportReportToPdf(sender As Object, e As EventArgs)
@@ -63,7 +63,7 @@ Partial Public Class frmPrintSlip
 
             Else
 
-                pdfExport.Export(AxViewer1.Document, saveFileDialog.FileName)
+                pdfExport.Export(Viewer.Document, saveFileDialog.FileName)
                 ' Opens the file with the program Windows associates with PDF, only after the
                 ' export has written it.
                 System.Diagnostics.Process.Start(saveFileDialog.FileName)

@@ -111,6 +111,19 @@ Namespace Global.Support
             Public Setting12, Setting18, Setting19, Setting20, Setting21, Setting22, Setting23, Setting28, Setting29, Setting30, Setting31, Setting53 As Double
             Public Setting13, Setting14, Setting15, Setting43, Setting47, Setting48, Setting49, Setting50, Setting51 As Byte
             Public Setting36, Setting37, Setting38, Setting39, Setting40, Setting41, Setting42, Setting44, Setting45, Setting46 As Boolean
+            ''' <summary>
+            ''' The slip print settings as frmPrintSlip reads them, typed from what each slot is read through.
+            ''' </summary>
+            Public SlipSetting01, SlipSetting02, SlipSetting03, SlipSetting04, SlipSetting05, SlipSetting06, SlipSetting07, SlipSetting08, SlipSetting09, SlipSetting10, SlipSetting11, SlipSetting12, SlipSetting14, SlipSetting15, SlipSetting19, SlipSetting20, SlipSetting27, SlipSetting28, SlipSetting29, SlipSetting30, SlipSetting35, SlipSetting36, SlipSetting37, SlipSetting38, SlipSetting39, SlipSetting40, SlipSetting41, SlipSetting42, SlipSetting43, SlipSetting44, SlipSetting45, SlipSetting47, SlipSetting48, SlipSetting49 As String
+            Public SlipSetting13, SlipSetting16, SlipSetting17, SlipSetting18, SlipSetting46 As Byte
+            Public SlipSetting21, SlipSetting22, SlipSetting23, SlipSetting24, SlipSetting25, SlipSetting26, SlipSetting31, SlipSetting32, SlipSetting33, SlipSetting34, SlipSetting50 As Boolean
+            Public SlipSetting51 As Integer
+            ''' <summary>
+            ''' What the slip and cash receipt reports read.
+            ''' </summary>
+            Public CompanyName, Website, Street, Area, Provincia, LogoFile, StampFile, SealFile, BookPageTag, Mode, HeaderLine1, HeaderLine2, HeaderText1, HeaderText2, BillHeader1, BillHeader2, BillFooter1, FooterText, FooterMessage, BelriRiaware, Pie, ReceiptNote, ReceiptNotes, RegistryNote As String
+            Public SlipFormat, PaperSizeOption, DiscountMode, ReceiptMode, RetentionMode As Integer
+            Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
         End Structure
     End Module
 End Namespace

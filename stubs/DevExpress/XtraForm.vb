@@ -7,6 +7,8 @@ Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits System.Windows.Forms.Form
+
+        Public ReadOnly Property Appearance As New Global.DevExpress.Utils.AppearanceObject
     End Class
 
     Public NotInheritable Class XtraMessageBox
