@@ -1,0 +1,18 @@
+Namespace Global.Support
+Friend NotInheritable Class Holder098
+    ''' <summary>
+    ''' Sets the paper width, in inches.
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal settings As DataDynamics.ActiveReports.PageSettings, ByVal value As Single)
+        settings.PaperWidth = value
+    End Sub
+
+    Friend Shared Sub Apply(ByVal settings As DataDynamics.ActiveReports.PageSettings, ByVal value As Single)
+        Invoke(settings, value)
+    End Sub
+
+    Friend Shared Sub SetValue(ByVal settings As DataDynamics.ActiveReports.PageSettings, ByVal value As Single)
+        Invoke(settings, value)
+    End Sub
+End Class
+End Namespace
