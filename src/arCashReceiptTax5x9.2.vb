@@ -37,7 +37,7 @@ Partial Public Class arCashReceiptTax5x9
     ''' event args changes once the index passes a limit taken from the current document's row
     ''' count.
     ''' </summary>
-    Private Sub OnDetailFetch(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnDetailFetch(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _fetchIndex = _fetchIndex + Support.ResourceReader.ReadInt32(149808)
 
         ' The test is strictly greater than, so an index equal to the limit still takes the Else
@@ -49,7 +49,7 @@ Partial Public Class arCashReceiptTax5x9
         End If
     End Sub
 
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         ' The comparison is turned into 1 or 0 and then checked against a resource value. That
         ' check picks between resetting the count and adding a step to it.
         If If(_instanceCount < Support.ResourceReader.ReadInt32(149820), 1, 0) = Support.ResourceReader.ReadInt32(149824) Then
@@ -63,7 +63,7 @@ Partial Public Class arCashReceiptTax5x9
     ''' Margins are set for every printer mode. Orientation, paper and the two sizes below are
     ''' changed only for one printer mode.
     ''' </summary>
-    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.GetPageSettings(Me)
         Support.FlightHolder.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149836)))
         Support.CreditNotes.SetValue(Support.GridHolder.GetMargins(settings), Support.ResourceReader.ReadSingle(149840))

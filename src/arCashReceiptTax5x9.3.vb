@@ -10,7 +10,7 @@ Partial Public Class arCashReceiptTax5x9
     ''' Fills the receipt from the active cash entry form before rendering. Amount fields come
     ''' from the form text, and visibility flags are read from stored resource values.
     ''' </summary>
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim firstForm, detailForm, currentForm As frmCashDetail
         ' When the receipt number check matches the stored value, all amount, word and comment
         ' fields are blanked and the data block is skipped. The citizen, reference,

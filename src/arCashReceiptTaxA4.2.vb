@@ -78,7 +78,7 @@ Partial Public Class arCashReceiptTaxA4
     ''' Runs once per fetch of the report and decides, through eArgs, what happens after the current
     ''' record.
     ''' </summary>
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The counter is a field, so it keeps its value between fetches. It is advanced before the
         ' comparison, so the test below always sees the new position.
         _cashReceiptId = _cashReceiptId + Support.ResourceReader.ReadInt32(153576)

@@ -6,7 +6,7 @@ Imports Support
 Partial Public Class arCashReceiptTaxA4
 	Inherits DataDynamics.ActiveReports.ActiveReport
 
-	Private Sub SetupReport(sender As Object, e As System.EventArgs)
+	Private Sub SetupReport(sender As Object, e As System.EventArgs) Handles Me.ReportStart
 		Dim settings As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
 		settings.Margins.Bottom = ActiveReport.CmToInch(ResourceReader.ReadSingle(153588))
 		settings.Margins.Left = ResourceReader.ReadSingle(153592)
@@ -55,7 +55,7 @@ Partial Public Class arCashReceiptTaxA4
 		Me.TextBox32.Text = ""
 	End Sub
 
-	Private Sub FormatDetail(sender As Object, e As EventArgs)
+	Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
 		Me.TextBox25.Text = CStr(_cashReceiptId) & StringTable2.GetString(3425)
 
 		' Row values come from the open cash detail form's grid, so that form must stay open while

@@ -12,7 +12,7 @@ Partial Public Class arCashReceiptTaxA4
     ''' are filled only when a receipt number is present. Company name, customer, notes and payment
     ''' marks are filled in every case.
     ''' </summary>
-    Private Sub FillFromCashDetail(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub FillFromCashDetail(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles PageFooter1.Format
 
         ' With no receipt number the amount and concept fields are left blank, so the form prints
         ' as an empty template.

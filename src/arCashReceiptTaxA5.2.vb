@@ -49,7 +49,7 @@ Partial Public Class arCashReceiptTaxA5
     ''' <summary>
     ''' Runs once per fetched record, so the running total grows with the number of records read.
     ''' </summary>
-    Private Sub FetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub FetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
         _pageCount = _pageCount + Support.ResourceReader.ReadInt32(157076)
         ' The test is strict: a total equal to the limit still takes the Else branch, and only a
         ' total past it selects the first flag.
@@ -63,7 +63,7 @@ Partial Public Class arCashReceiptTaxA5
     ''' <summary>
     ''' Runs at report start and either replaces the shared count or adds to it.
     ''' </summary>
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' The comparison becomes 1 or 0 before it is matched against a stored value, so the branch
         ' taken depends on that value as well as the comparison.
         If If(_instanceCount < Support.ResourceReader.ReadInt32(157088), 1, 0) = Support.ResourceReader.ReadInt32(157092) Then

@@ -9,7 +9,7 @@ Partial Public Class arCashReceiptTaxA5
 	''' Runs at report start and copies the active document's cash detail screen into the receipt
 	''' controls; every value is read from that screen at this moment.
 	''' </summary>
-	Private Sub HandleReportStart2(sender As Object, args As EventArgs)
+	Private Sub HandleReportStart2(sender As Object, args As EventArgs) Handles Me.ReportStart
 		Dim detailForm, cashForm, paymentForm As frmCashDetail
 		' The check on the customer text picks the branch: when it holds, the amount and text
 		' boxes are emptied instead of filled.

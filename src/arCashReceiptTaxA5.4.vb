@@ -36,7 +36,7 @@ Partial Public Class arCashReceiptTaxA5
     ''' same output. The receipt form must be open, because the number and date are read straight
     ''' from its controls.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
 
         TextSetter.Apply(lblEmpresa, StringTable2.GetString(295577))
         ' The label font is built at run time from a stored name and two stored numbers, so it

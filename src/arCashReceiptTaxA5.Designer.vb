@@ -133,6 +133,282 @@ Partial Public Class arCashReceiptTaxA5
     Private WithEvents CrossSectionLine04 As DataDynamics.ActiveReports.CrossSectionLine
 
     Private WithEvents CrossSectionLine05 As DataDynamics.ActiveReports.CrossSectionLine
+
+    Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblCurrency As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaidBy As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblTaxCaption1 As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents lblTaxCaption2 As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents lblTaxCaption3 As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents lblTaxCaption4 As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
+    Friend WithEvents picStamp As DataDynamics.ActiveReports.Picture
+    Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtBalance As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustomer As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDiscountAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtNetAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtNotes As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtOtherTaxAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReference As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRemarks As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTaxAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTotal As DataDynamics.ActiveReports.TextBox
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PageHeaderSection = New DataDynamics.ActiveReports.PageHeader()
+        Me.DetailSection = New DataDynamics.ActiveReports.Detail()
+        Me.PageFooterSection = New DataDynamics.ActiveReports.PageFooter()
+        Me.txtCustomer = New DataDynamics.ActiveReports.TextBox()
+        Me.txtNetAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDiscountAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtBalance = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTaxAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtOtherTaxAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTotal = New DataDynamics.ActiveReports.TextBox()
+        Me.txtAmountInWords = New DataDynamics.ActiveReports.TextBox()
+        Me.txtNotes = New DataDynamics.ActiveReports.TextBox()
+        Me.txtRemarks = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
+        Me.lblCurrency = New DataDynamics.ActiveReports.Label()
+        Me.lblTaxCaption1 = New DataDynamics.ActiveReports.CheckBox()
+        Me.lblTaxCaption2 = New DataDynamics.ActiveReports.CheckBox()
+        Me.lblTaxCaption3 = New DataDynamics.ActiveReports.CheckBox()
+        Me.lblTaxCaption4 = New DataDynamics.ActiveReports.CheckBox()
+        Me.txtReference = New DataDynamics.ActiveReports.TextBox()
+        Me.picLogo = New DataDynamics.ActiveReports.Picture()
+        Me.picStamp = New DataDynamics.ActiveReports.Picture()
+        Me.lblDate = New DataDynamics.ActiveReports.Label()
+        Me.lblPaidBy = New DataDynamics.ActiveReports.Label()
+        Me.lblChequeDate = New DataDynamics.ActiveReports.Label()
+        Me.lblEmpresa = New DataDynamics.ActiveReports.Label()
+        Me.lblTitulo = New DataDynamics.ActiveReports.Label()
+        Me.txtEmpresa = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDireccion = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCabecera = New DataDynamics.ActiveReports.TextBox()
+        Me.txtPie = New DataDynamics.ActiveReports.TextBox()
+        Me.txtNumero = New DataDynamics.ActiveReports.TextBox()
+        Me.txtConcepto1 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtConcepto2 = New DataDynamics.ActiveReports.TextBox()
+        Me.lblConcepto = New DataDynamics.ActiveReports.Label()
+        Me.txtConcepto3 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtConcepto4 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtFecha = New DataDynamics.ActiveReports.TextBox()
+        Me.txtOculto = New DataDynamics.ActiveReports.TextBox()
+        Me.ctlOculto1 = New DataDynamics.ActiveReports.Label()
+        Me.ctlOculto2 = New DataDynamics.ActiveReports.Label()
+        '
+        'PageHeaderSection
+        '
+        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtCustomer, Me.txtNetAmount, Me.txtDiscountAmount, Me.txtBalance, Me.txtTaxAmount, Me.txtOtherTaxAmount, Me.txtTotal, Me.txtAmountInWords, Me.txtNotes, Me.txtRemarks, Me.txtDiscount, Me.lblCurrency, Me.lblTaxCaption1, Me.lblTaxCaption2, Me.lblTaxCaption3, Me.lblTaxCaption4, Me.txtReference, Me.picLogo, Me.picStamp, Me.lblDate, Me.lblPaidBy, Me.lblChequeDate})
+        Me.PageHeaderSection.Height = 1.76!
+        Me.PageHeaderSection.Name = "PageHeaderSection"
+        Me.txtCustomer.Name = "txtCustomer"
+        Me.txtCustomer.Left = 0.00!
+        Me.txtCustomer.Top = 0.00!
+        Me.txtCustomer.Width = 2.40!
+        Me.txtCustomer.Height = 0.2!
+        Me.txtNetAmount.Name = "txtNetAmount"
+        Me.txtNetAmount.Left = 2.50!
+        Me.txtNetAmount.Top = 0.00!
+        Me.txtNetAmount.Width = 2.40!
+        Me.txtNetAmount.Height = 0.2!
+        Me.txtDiscountAmount.Name = "txtDiscountAmount"
+        Me.txtDiscountAmount.Left = 5.00!
+        Me.txtDiscountAmount.Top = 0.00!
+        Me.txtDiscountAmount.Width = 2.40!
+        Me.txtDiscountAmount.Height = 0.2!
+        Me.txtBalance.Name = "txtBalance"
+        Me.txtBalance.Left = 0.00!
+        Me.txtBalance.Top = 0.22!
+        Me.txtBalance.Width = 2.40!
+        Me.txtBalance.Height = 0.2!
+        Me.txtTaxAmount.Name = "txtTaxAmount"
+        Me.txtTaxAmount.Left = 2.50!
+        Me.txtTaxAmount.Top = 0.22!
+        Me.txtTaxAmount.Width = 2.40!
+        Me.txtTaxAmount.Height = 0.2!
+        Me.txtOtherTaxAmount.Name = "txtOtherTaxAmount"
+        Me.txtOtherTaxAmount.Left = 5.00!
+        Me.txtOtherTaxAmount.Top = 0.22!
+        Me.txtOtherTaxAmount.Width = 2.40!
+        Me.txtOtherTaxAmount.Height = 0.2!
+        Me.txtTotal.Name = "txtTotal"
+        Me.txtTotal.Left = 0.00!
+        Me.txtTotal.Top = 0.44!
+        Me.txtTotal.Width = 2.40!
+        Me.txtTotal.Height = 0.2!
+        Me.txtAmountInWords.Name = "txtAmountInWords"
+        Me.txtAmountInWords.Left = 2.50!
+        Me.txtAmountInWords.Top = 0.44!
+        Me.txtAmountInWords.Width = 2.40!
+        Me.txtAmountInWords.Height = 0.2!
+        Me.txtNotes.Name = "txtNotes"
+        Me.txtNotes.Left = 5.00!
+        Me.txtNotes.Top = 0.44!
+        Me.txtNotes.Width = 2.40!
+        Me.txtNotes.Height = 0.2!
+        Me.txtRemarks.Name = "txtRemarks"
+        Me.txtRemarks.Left = 0.00!
+        Me.txtRemarks.Top = 0.66!
+        Me.txtRemarks.Width = 2.40!
+        Me.txtRemarks.Height = 0.2!
+        Me.txtDiscount.Name = "txtDiscount"
+        Me.txtDiscount.Left = 2.50!
+        Me.txtDiscount.Top = 0.66!
+        Me.txtDiscount.Width = 2.40!
+        Me.txtDiscount.Height = 0.2!
+        Me.lblCurrency.Name = "lblCurrency"
+        Me.lblCurrency.Left = 5.00!
+        Me.lblCurrency.Top = 0.66!
+        Me.lblCurrency.Width = 2.40!
+        Me.lblCurrency.Height = 0.2!
+        Me.lblTaxCaption1.Name = "lblTaxCaption1"
+        Me.lblTaxCaption1.Left = 0.00!
+        Me.lblTaxCaption1.Top = 0.88!
+        Me.lblTaxCaption1.Width = 2.40!
+        Me.lblTaxCaption1.Height = 0.2!
+        Me.lblTaxCaption2.Name = "lblTaxCaption2"
+        Me.lblTaxCaption2.Left = 2.50!
+        Me.lblTaxCaption2.Top = 0.88!
+        Me.lblTaxCaption2.Width = 2.40!
+        Me.lblTaxCaption2.Height = 0.2!
+        Me.lblTaxCaption3.Name = "lblTaxCaption3"
+        Me.lblTaxCaption3.Left = 5.00!
+        Me.lblTaxCaption3.Top = 0.88!
+        Me.lblTaxCaption3.Width = 2.40!
+        Me.lblTaxCaption3.Height = 0.2!
+        Me.lblTaxCaption4.Name = "lblTaxCaption4"
+        Me.lblTaxCaption4.Left = 0.00!
+        Me.lblTaxCaption4.Top = 1.10!
+        Me.lblTaxCaption4.Width = 2.40!
+        Me.lblTaxCaption4.Height = 0.2!
+        Me.txtReference.Name = "txtReference"
+        Me.txtReference.Left = 2.50!
+        Me.txtReference.Top = 1.10!
+        Me.txtReference.Width = 2.40!
+        Me.txtReference.Height = 0.2!
+        Me.picLogo.Name = "picLogo"
+        Me.picLogo.Left = 5.00!
+        Me.picLogo.Top = 1.10!
+        Me.picLogo.Width = 2.40!
+        Me.picLogo.Height = 0.2!
+        Me.picStamp.Name = "picStamp"
+        Me.picStamp.Left = 0.00!
+        Me.picStamp.Top = 1.32!
+        Me.picStamp.Width = 2.40!
+        Me.picStamp.Height = 0.2!
+        Me.lblDate.Name = "lblDate"
+        Me.lblDate.Left = 2.50!
+        Me.lblDate.Top = 1.32!
+        Me.lblDate.Width = 2.40!
+        Me.lblDate.Height = 0.2!
+        Me.lblPaidBy.Name = "lblPaidBy"
+        Me.lblPaidBy.Left = 5.00!
+        Me.lblPaidBy.Top = 1.32!
+        Me.lblPaidBy.Width = 2.40!
+        Me.lblPaidBy.Height = 0.2!
+        Me.lblChequeDate.Name = "lblChequeDate"
+        Me.lblChequeDate.Left = 0.00!
+        Me.lblChequeDate.Top = 1.54!
+        Me.lblChequeDate.Width = 2.40!
+        Me.lblChequeDate.Height = 0.2!
+        '
+        'DetailSection
+        '
+        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblEmpresa, Me.lblTitulo, Me.txtEmpresa, Me.txtDireccion, Me.txtCabecera, Me.txtPie, Me.txtNumero, Me.txtConcepto1, Me.txtConcepto2, Me.lblConcepto, Me.txtConcepto3, Me.txtConcepto4, Me.txtFecha, Me.txtOculto, Me.ctlOculto1, Me.ctlOculto2})
+        Me.DetailSection.Height = 1.32!
+        Me.DetailSection.Name = "DetailSection"
+        Me.lblEmpresa.Name = "lblEmpresa"
+        Me.lblEmpresa.Left = 0.00!
+        Me.lblEmpresa.Top = 0.00!
+        Me.lblEmpresa.Width = 2.40!
+        Me.lblEmpresa.Height = 0.2!
+        Me.lblTitulo.Name = "lblTitulo"
+        Me.lblTitulo.Left = 2.50!
+        Me.lblTitulo.Top = 0.00!
+        Me.lblTitulo.Width = 2.40!
+        Me.lblTitulo.Height = 0.2!
+        Me.txtEmpresa.Name = "txtEmpresa"
+        Me.txtEmpresa.Left = 5.00!
+        Me.txtEmpresa.Top = 0.00!
+        Me.txtEmpresa.Width = 2.40!
+        Me.txtEmpresa.Height = 0.2!
+        Me.txtDireccion.Name = "txtDireccion"
+        Me.txtDireccion.Left = 0.00!
+        Me.txtDireccion.Top = 0.22!
+        Me.txtDireccion.Width = 2.40!
+        Me.txtDireccion.Height = 0.2!
+        Me.txtCabecera.Name = "txtCabecera"
+        Me.txtCabecera.Left = 2.50!
+        Me.txtCabecera.Top = 0.22!
+        Me.txtCabecera.Width = 2.40!
+        Me.txtCabecera.Height = 0.2!
+        Me.txtPie.Name = "txtPie"
+        Me.txtPie.Left = 5.00!
+        Me.txtPie.Top = 0.22!
+        Me.txtPie.Width = 2.40!
+        Me.txtPie.Height = 0.2!
+        Me.txtNumero.Name = "txtNumero"
+        Me.txtNumero.Left = 0.00!
+        Me.txtNumero.Top = 0.44!
+        Me.txtNumero.Width = 2.40!
+        Me.txtNumero.Height = 0.2!
+        Me.txtConcepto1.Name = "txtConcepto1"
+        Me.txtConcepto1.Left = 2.50!
+        Me.txtConcepto1.Top = 0.44!
+        Me.txtConcepto1.Width = 2.40!
+        Me.txtConcepto1.Height = 0.2!
+        Me.txtConcepto2.Name = "txtConcepto2"
+        Me.txtConcepto2.Left = 5.00!
+        Me.txtConcepto2.Top = 0.44!
+        Me.txtConcepto2.Width = 2.40!
+        Me.txtConcepto2.Height = 0.2!
+        Me.lblConcepto.Name = "lblConcepto"
+        Me.lblConcepto.Left = 0.00!
+        Me.lblConcepto.Top = 0.66!
+        Me.lblConcepto.Width = 2.40!
+        Me.lblConcepto.Height = 0.2!
+        Me.txtConcepto3.Name = "txtConcepto3"
+        Me.txtConcepto3.Left = 2.50!
+        Me.txtConcepto3.Top = 0.66!
+        Me.txtConcepto3.Width = 2.40!
+        Me.txtConcepto3.Height = 0.2!
+        Me.txtConcepto4.Name = "txtConcepto4"
+        Me.txtConcepto4.Left = 5.00!
+        Me.txtConcepto4.Top = 0.66!
+        Me.txtConcepto4.Width = 2.40!
+        Me.txtConcepto4.Height = 0.2!
+        Me.txtFecha.Name = "txtFecha"
+        Me.txtFecha.Left = 0.00!
+        Me.txtFecha.Top = 0.88!
+        Me.txtFecha.Width = 2.40!
+        Me.txtFecha.Height = 0.2!
+        Me.txtOculto.Name = "txtOculto"
+        Me.txtOculto.Left = 2.50!
+        Me.txtOculto.Top = 0.88!
+        Me.txtOculto.Width = 2.40!
+        Me.txtOculto.Height = 0.2!
+        Me.ctlOculto1.Name = "ctlOculto1"
+        Me.ctlOculto1.Left = 5.00!
+        Me.ctlOculto1.Top = 0.88!
+        Me.ctlOculto1.Width = 2.40!
+        Me.ctlOculto1.Height = 0.2!
+        Me.ctlOculto2.Name = "ctlOculto2"
+        Me.ctlOculto2.Left = 0.00!
+        Me.ctlOculto2.Top = 1.10!
+        Me.ctlOculto2.Width = 2.40!
+        Me.ctlOculto2.Height = 0.2!
+        '
+        'PageFooterSection
+        '
+        Me.PageFooterSection.Height = 0.25!
+        Me.PageFooterSection.Name = "PageFooterSection"
+        Me.Sections.Add(Me.PageHeaderSection)
+        Me.Sections.Add(Me.DetailSection)
+        Me.Sections.Add(Me.PageFooterSection)
+    End Sub
 End Class
 #End Region
 #End Region

@@ -2,6 +2,11 @@
 Partial Class arPrintSlip3Inch
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     'ActiveReport overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
@@ -40,7 +45,6 @@ Partial Class arPrintSlip3Inch
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(arPrintSlip3Inch))
         Me.PageHeader1 = New DataDynamics.ActiveReports.PageHeader
         Me.lblHeaderBill1 = New DataDynamics.ActiveReports.Label
         Me.lblHeaderBill2 = New DataDynamics.ActiveReports.Label
