@@ -90,10 +90,13 @@ Partial Public Class arCashReceiptTax5x9
 
 
     Friend WithEvents lblCitizenName As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblCopies As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCustomer As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblFees As DataDynamics.ActiveReports.Label
     Friend WithEvents lblNonLienedPayments As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents lblPayments As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents lblPrepayments As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents lblPrincipal As DataDynamics.ActiveReports.Label
     Friend WithEvents lblTaxCharged As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents ReceiptField01 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents ReceiptField02 As DataDynamics.ActiveReports.TextBox
@@ -122,6 +125,7 @@ Partial Public Class arCashReceiptTax5x9
     Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtBookPage As DataDynamics.ActiveReports.Picture
     Friend WithEvents txtComment As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCopies As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtFee As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtNetAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReceiptNo As DataDynamics.ActiveReports.TextBox
@@ -155,6 +159,10 @@ Partial Public Class arCashReceiptTax5x9
         Me.txtTransNumber = New DataDynamics.ActiveReports.TextBox()
         Me.lblCitizenName = New DataDynamics.ActiveReports.Label()
         Me.txtReference = New DataDynamics.ActiveReports.TextBox()
+        Me.lblCopies = New DataDynamics.ActiveReports.Label()
+        Me.txtCopies = New DataDynamics.ActiveReports.TextBox()
+        Me.lblFees = New DataDynamics.ActiveReports.Label()
+        Me.lblPrincipal = New DataDynamics.ActiveReports.Label()
         Me.ReceiptField01 = New DataDynamics.ActiveReports.TextBox()
         Me.ReceiptField02 = New DataDynamics.ActiveReports.TextBox()
         Me.ReceiptField03 = New DataDynamics.ActiveReports.TextBox()
@@ -186,8 +194,8 @@ Partial Public Class arCashReceiptTax5x9
         '
         'PageHeader
         '
-        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtReceiptNo, Me.txtAmount, Me.txtTax, Me.txtNetAmount, Me.txtFee, Me.txtDiscount, Me.txtTotal, Me.txtAmountInWords, Me.txtComment, Me.lblCustomer, Me.lblTaxCharged, Me.lblPrepayments, Me.lblPayments, Me.lblNonLienedPayments, Me.txtRemarks, Me.txtBookPage, Me.txtTransNumber, Me.lblCitizenName, Me.txtReference, Me.ReceiptField01, Me.ReceiptField02, Me.ReceiptField03, Me.ReceiptField04, Me.ReceiptField05, Me.ReceiptField06, Me.ReceiptField07, Me.BankTextBox, Me.BankRefTextBox, Me.BankBranchTextBox, Me.ReceiptField08, Me.ReceiptField09, Me.ReceiptField10, Me.ReceiptField11, Me.ReceiptField12, Me.ReceiptField13, Me.ReceiptField14, Me.ReceiptField15, Me.ReceiptField16, Me.ReceiptField17, Me.ReceiptField18, Me.ReceiptField19, Me.ReceiptField20, Me.ReceiptField21, Me.ReceiptField22, Me.ReceiptField23, Me.ReceiptField24, Me.ConditionTextBox})
-        Me.PageHeader.Height = 3.52!
+        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtReceiptNo, Me.txtAmount, Me.txtTax, Me.txtNetAmount, Me.txtFee, Me.txtDiscount, Me.txtTotal, Me.txtAmountInWords, Me.txtComment, Me.lblCustomer, Me.lblTaxCharged, Me.lblPrepayments, Me.lblPayments, Me.lblNonLienedPayments, Me.txtRemarks, Me.txtBookPage, Me.txtTransNumber, Me.lblCitizenName, Me.txtReference, Me.lblCopies, Me.txtCopies, Me.lblFees, Me.lblPrincipal, Me.ReceiptField01, Me.ReceiptField02, Me.ReceiptField03, Me.ReceiptField04, Me.ReceiptField05, Me.ReceiptField06, Me.ReceiptField07, Me.BankTextBox, Me.BankRefTextBox, Me.BankBranchTextBox, Me.ReceiptField08, Me.ReceiptField09, Me.ReceiptField10, Me.ReceiptField11, Me.ReceiptField12, Me.ReceiptField13, Me.ReceiptField14, Me.ReceiptField15, Me.ReceiptField16, Me.ReceiptField17, Me.ReceiptField18, Me.ReceiptField19, Me.ReceiptField20, Me.ReceiptField21, Me.ReceiptField22, Me.ReceiptField23, Me.ReceiptField24, Me.ConditionTextBox})
+        Me.PageHeader.Height = 3.74!
         Me.PageHeader.Name = "PageHeader"
         Me.txtReceiptNo.Name = "txtReceiptNo"
         Me.txtReceiptNo.Left = 0.00!
@@ -284,144 +292,164 @@ Partial Public Class arCashReceiptTax5x9
         Me.txtReference.Top = 1.32!
         Me.txtReference.Width = 2.40!
         Me.txtReference.Height = 0.2!
+        Me.lblCopies.Name = "lblCopies"
+        Me.lblCopies.Left = 2.50!
+        Me.lblCopies.Top = 1.32!
+        Me.lblCopies.Width = 2.40!
+        Me.lblCopies.Height = 0.2!
+        Me.txtCopies.Name = "txtCopies"
+        Me.txtCopies.Left = 5.00!
+        Me.txtCopies.Top = 1.32!
+        Me.txtCopies.Width = 2.40!
+        Me.txtCopies.Height = 0.2!
+        Me.lblFees.Name = "lblFees"
+        Me.lblFees.Left = 0.00!
+        Me.lblFees.Top = 1.54!
+        Me.lblFees.Width = 2.40!
+        Me.lblFees.Height = 0.2!
+        Me.lblPrincipal.Name = "lblPrincipal"
+        Me.lblPrincipal.Left = 2.50!
+        Me.lblPrincipal.Top = 1.54!
+        Me.lblPrincipal.Width = 2.40!
+        Me.lblPrincipal.Height = 0.2!
         Me.ReceiptField01.Name = "ReceiptField01"
-        Me.ReceiptField01.Left = 2.50!
-        Me.ReceiptField01.Top = 1.32!
+        Me.ReceiptField01.Left = 5.00!
+        Me.ReceiptField01.Top = 1.54!
         Me.ReceiptField01.Width = 2.40!
         Me.ReceiptField01.Height = 0.2!
         Me.ReceiptField02.Name = "ReceiptField02"
-        Me.ReceiptField02.Left = 5.00!
-        Me.ReceiptField02.Top = 1.32!
+        Me.ReceiptField02.Left = 0.00!
+        Me.ReceiptField02.Top = 1.76!
         Me.ReceiptField02.Width = 2.40!
         Me.ReceiptField02.Height = 0.2!
         Me.ReceiptField03.Name = "ReceiptField03"
-        Me.ReceiptField03.Left = 0.00!
-        Me.ReceiptField03.Top = 1.54!
+        Me.ReceiptField03.Left = 2.50!
+        Me.ReceiptField03.Top = 1.76!
         Me.ReceiptField03.Width = 2.40!
         Me.ReceiptField03.Height = 0.2!
         Me.ReceiptField04.Name = "ReceiptField04"
-        Me.ReceiptField04.Left = 2.50!
-        Me.ReceiptField04.Top = 1.54!
+        Me.ReceiptField04.Left = 5.00!
+        Me.ReceiptField04.Top = 1.76!
         Me.ReceiptField04.Width = 2.40!
         Me.ReceiptField04.Height = 0.2!
         Me.ReceiptField05.Name = "ReceiptField05"
-        Me.ReceiptField05.Left = 5.00!
-        Me.ReceiptField05.Top = 1.54!
+        Me.ReceiptField05.Left = 0.00!
+        Me.ReceiptField05.Top = 1.98!
         Me.ReceiptField05.Width = 2.40!
         Me.ReceiptField05.Height = 0.2!
         Me.ReceiptField06.Name = "ReceiptField06"
-        Me.ReceiptField06.Left = 0.00!
-        Me.ReceiptField06.Top = 1.76!
+        Me.ReceiptField06.Left = 2.50!
+        Me.ReceiptField06.Top = 1.98!
         Me.ReceiptField06.Width = 2.40!
         Me.ReceiptField06.Height = 0.2!
         Me.ReceiptField07.Name = "ReceiptField07"
-        Me.ReceiptField07.Left = 2.50!
-        Me.ReceiptField07.Top = 1.76!
+        Me.ReceiptField07.Left = 5.00!
+        Me.ReceiptField07.Top = 1.98!
         Me.ReceiptField07.Width = 2.40!
         Me.ReceiptField07.Height = 0.2!
         Me.BankTextBox.Name = "BankTextBox"
-        Me.BankTextBox.Left = 5.00!
-        Me.BankTextBox.Top = 1.76!
+        Me.BankTextBox.Left = 0.00!
+        Me.BankTextBox.Top = 2.20!
         Me.BankTextBox.Width = 2.40!
         Me.BankTextBox.Height = 0.2!
         Me.BankRefTextBox.Name = "BankRefTextBox"
-        Me.BankRefTextBox.Left = 0.00!
-        Me.BankRefTextBox.Top = 1.98!
+        Me.BankRefTextBox.Left = 2.50!
+        Me.BankRefTextBox.Top = 2.20!
         Me.BankRefTextBox.Width = 2.40!
         Me.BankRefTextBox.Height = 0.2!
         Me.BankBranchTextBox.Name = "BankBranchTextBox"
-        Me.BankBranchTextBox.Left = 2.50!
-        Me.BankBranchTextBox.Top = 1.98!
+        Me.BankBranchTextBox.Left = 5.00!
+        Me.BankBranchTextBox.Top = 2.20!
         Me.BankBranchTextBox.Width = 2.40!
         Me.BankBranchTextBox.Height = 0.2!
         Me.ReceiptField08.Name = "ReceiptField08"
-        Me.ReceiptField08.Left = 5.00!
-        Me.ReceiptField08.Top = 1.98!
+        Me.ReceiptField08.Left = 0.00!
+        Me.ReceiptField08.Top = 2.42!
         Me.ReceiptField08.Width = 2.40!
         Me.ReceiptField08.Height = 0.2!
         Me.ReceiptField09.Name = "ReceiptField09"
-        Me.ReceiptField09.Left = 0.00!
-        Me.ReceiptField09.Top = 2.20!
+        Me.ReceiptField09.Left = 2.50!
+        Me.ReceiptField09.Top = 2.42!
         Me.ReceiptField09.Width = 2.40!
         Me.ReceiptField09.Height = 0.2!
         Me.ReceiptField10.Name = "ReceiptField10"
-        Me.ReceiptField10.Left = 2.50!
-        Me.ReceiptField10.Top = 2.20!
+        Me.ReceiptField10.Left = 5.00!
+        Me.ReceiptField10.Top = 2.42!
         Me.ReceiptField10.Width = 2.40!
         Me.ReceiptField10.Height = 0.2!
         Me.ReceiptField11.Name = "ReceiptField11"
-        Me.ReceiptField11.Left = 5.00!
-        Me.ReceiptField11.Top = 2.20!
+        Me.ReceiptField11.Left = 0.00!
+        Me.ReceiptField11.Top = 2.64!
         Me.ReceiptField11.Width = 2.40!
         Me.ReceiptField11.Height = 0.2!
         Me.ReceiptField12.Name = "ReceiptField12"
-        Me.ReceiptField12.Left = 0.00!
-        Me.ReceiptField12.Top = 2.42!
+        Me.ReceiptField12.Left = 2.50!
+        Me.ReceiptField12.Top = 2.64!
         Me.ReceiptField12.Width = 2.40!
         Me.ReceiptField12.Height = 0.2!
         Me.ReceiptField13.Name = "ReceiptField13"
-        Me.ReceiptField13.Left = 2.50!
-        Me.ReceiptField13.Top = 2.42!
+        Me.ReceiptField13.Left = 5.00!
+        Me.ReceiptField13.Top = 2.64!
         Me.ReceiptField13.Width = 2.40!
         Me.ReceiptField13.Height = 0.2!
         Me.ReceiptField14.Name = "ReceiptField14"
-        Me.ReceiptField14.Left = 5.00!
-        Me.ReceiptField14.Top = 2.42!
+        Me.ReceiptField14.Left = 0.00!
+        Me.ReceiptField14.Top = 2.86!
         Me.ReceiptField14.Width = 2.40!
         Me.ReceiptField14.Height = 0.2!
         Me.ReceiptField15.Name = "ReceiptField15"
-        Me.ReceiptField15.Left = 0.00!
-        Me.ReceiptField15.Top = 2.64!
+        Me.ReceiptField15.Left = 2.50!
+        Me.ReceiptField15.Top = 2.86!
         Me.ReceiptField15.Width = 2.40!
         Me.ReceiptField15.Height = 0.2!
         Me.ReceiptField16.Name = "ReceiptField16"
-        Me.ReceiptField16.Left = 2.50!
-        Me.ReceiptField16.Top = 2.64!
+        Me.ReceiptField16.Left = 5.00!
+        Me.ReceiptField16.Top = 2.86!
         Me.ReceiptField16.Width = 2.40!
         Me.ReceiptField16.Height = 0.2!
         Me.ReceiptField17.Name = "ReceiptField17"
-        Me.ReceiptField17.Left = 5.00!
-        Me.ReceiptField17.Top = 2.64!
+        Me.ReceiptField17.Left = 0.00!
+        Me.ReceiptField17.Top = 3.08!
         Me.ReceiptField17.Width = 2.40!
         Me.ReceiptField17.Height = 0.2!
         Me.ReceiptField18.Name = "ReceiptField18"
-        Me.ReceiptField18.Left = 0.00!
-        Me.ReceiptField18.Top = 2.86!
+        Me.ReceiptField18.Left = 2.50!
+        Me.ReceiptField18.Top = 3.08!
         Me.ReceiptField18.Width = 2.40!
         Me.ReceiptField18.Height = 0.2!
         Me.ReceiptField19.Name = "ReceiptField19"
-        Me.ReceiptField19.Left = 2.50!
-        Me.ReceiptField19.Top = 2.86!
+        Me.ReceiptField19.Left = 5.00!
+        Me.ReceiptField19.Top = 3.08!
         Me.ReceiptField19.Width = 2.40!
         Me.ReceiptField19.Height = 0.2!
         Me.ReceiptField20.Name = "ReceiptField20"
-        Me.ReceiptField20.Left = 5.00!
-        Me.ReceiptField20.Top = 2.86!
+        Me.ReceiptField20.Left = 0.00!
+        Me.ReceiptField20.Top = 3.30!
         Me.ReceiptField20.Width = 2.40!
         Me.ReceiptField20.Height = 0.2!
         Me.ReceiptField21.Name = "ReceiptField21"
-        Me.ReceiptField21.Left = 0.00!
-        Me.ReceiptField21.Top = 3.08!
+        Me.ReceiptField21.Left = 2.50!
+        Me.ReceiptField21.Top = 3.30!
         Me.ReceiptField21.Width = 2.40!
         Me.ReceiptField21.Height = 0.2!
         Me.ReceiptField22.Name = "ReceiptField22"
-        Me.ReceiptField22.Left = 2.50!
-        Me.ReceiptField22.Top = 3.08!
+        Me.ReceiptField22.Left = 5.00!
+        Me.ReceiptField22.Top = 3.30!
         Me.ReceiptField22.Width = 2.40!
         Me.ReceiptField22.Height = 0.2!
         Me.ReceiptField23.Name = "ReceiptField23"
-        Me.ReceiptField23.Left = 5.00!
-        Me.ReceiptField23.Top = 3.08!
+        Me.ReceiptField23.Left = 0.00!
+        Me.ReceiptField23.Top = 3.52!
         Me.ReceiptField23.Width = 2.40!
         Me.ReceiptField23.Height = 0.2!
         Me.ReceiptField24.Name = "ReceiptField24"
-        Me.ReceiptField24.Left = 0.00!
-        Me.ReceiptField24.Top = 3.30!
+        Me.ReceiptField24.Left = 2.50!
+        Me.ReceiptField24.Top = 3.52!
         Me.ReceiptField24.Width = 2.40!
         Me.ReceiptField24.Height = 0.2!
         Me.ConditionTextBox.Name = "ConditionTextBox"
-        Me.ConditionTextBox.Left = 2.50!
-        Me.ConditionTextBox.Top = 3.30!
+        Me.ConditionTextBox.Left = 5.00!
+        Me.ConditionTextBox.Top = 3.52!
         Me.ConditionTextBox.Width = 2.40!
         Me.ConditionTextBox.Height = 0.2!
         '

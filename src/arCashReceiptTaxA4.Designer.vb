@@ -6,6 +6,8 @@ Partial Public Class arCashReceiptTaxA4
 
     Friend WithEvents barDocumentNumber As DataDynamics.ActiveReports.Barcode
     Friend WithEvents DocumentNumber As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblAccount As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblBank As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCompanyName As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCustomerInfo As DataDynamics.ActiveReports.Label
     Friend WithEvents lblDocumentType As DataDynamics.ActiveReports.Label
@@ -61,6 +63,7 @@ Partial Public Class arCashReceiptTaxA4
     Friend WithEvents TextBox7 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TextBox8 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TextBox9 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtAccount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompany As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtConcept As DataDynamics.ActiveReports.TextBox
@@ -167,6 +170,9 @@ Partial Public Class arCashReceiptTaxA4
         Me.txtCustomer = New DataDynamics.ActiveReports.TextBox()
         Me.lblPaymentDate = New DataDynamics.ActiveReports.Label()
         Me.txtBank = New DataDynamics.ActiveReports.TextBox()
+        Me.txtAccount = New DataDynamics.ActiveReports.TextBox()
+        Me.lblBank = New DataDynamics.ActiveReports.Label()
+        Me.lblAccount = New DataDynamics.ActiveReports.Label()
         '
         'PageHeader1
         '
@@ -464,8 +470,8 @@ Partial Public Class arCashReceiptTaxA4
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtNumber, Me.txtSubtotal, Me.txtIRRetention, Me.txtNetAmount, Me.txtIVARetention, Me.txtMunicipalRetention, Me.txtTotalPaid, Me.txtAmountInWords, Me.txtNotes, Me.txtConcept, Me.lblIRRate, Me.lblMark1, Me.lblMark2, Me.lblMark3, Me.lblMark4, Me.txtReference, Me.picLogo, Me.picSeal, Me.lblTaxId, Me.lblPhone, Me.lblPrintDate, Me.lblCompanyName, Me.lblReceivedFrom, Me.txtCustomer, Me.lblPaymentDate, Me.txtBank})
-        Me.PageFooter1.Height = 1.98!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtNumber, Me.txtSubtotal, Me.txtIRRetention, Me.txtNetAmount, Me.txtIVARetention, Me.txtMunicipalRetention, Me.txtTotalPaid, Me.txtAmountInWords, Me.txtNotes, Me.txtConcept, Me.lblIRRate, Me.lblMark1, Me.lblMark2, Me.lblMark3, Me.lblMark4, Me.txtReference, Me.picLogo, Me.picSeal, Me.lblTaxId, Me.lblPhone, Me.lblPrintDate, Me.lblCompanyName, Me.lblReceivedFrom, Me.txtCustomer, Me.lblPaymentDate, Me.txtBank, Me.txtAccount, Me.lblBank, Me.lblAccount})
+        Me.PageFooter1.Height = 2.20!
         Me.PageFooter1.Name = "PageFooter1"
         Me.txtNumber.Name = "txtNumber"
         Me.txtNumber.Left = 0.00!
@@ -597,6 +603,21 @@ Partial Public Class arCashReceiptTaxA4
         Me.txtBank.Top = 1.76!
         Me.txtBank.Width = 2.40!
         Me.txtBank.Height = 0.2!
+        Me.txtAccount.Name = "txtAccount"
+        Me.txtAccount.Left = 5.00!
+        Me.txtAccount.Top = 1.76!
+        Me.txtAccount.Width = 2.40!
+        Me.txtAccount.Height = 0.2!
+        Me.lblBank.Name = "lblBank"
+        Me.lblBank.Left = 0.00!
+        Me.lblBank.Top = 1.98!
+        Me.lblBank.Width = 2.40!
+        Me.lblBank.Height = 0.2!
+        Me.lblAccount.Name = "lblAccount"
+        Me.lblAccount.Left = 2.50!
+        Me.lblAccount.Top = 1.98!
+        Me.lblAccount.Width = 2.40!
+        Me.lblAccount.Height = 0.2!
         Me.Sections.Add(Me.PageHeader1)
         Me.Sections.Add(Me.Detail1)
         Me.Sections.Add(Me.PageFooter1)

@@ -134,6 +134,8 @@ Partial Public Class arCashReceiptTaxA5
 
     Private WithEvents CrossSectionLine05 As DataDynamics.ActiveReports.CrossSectionLine
 
+    Friend WithEvents lblBankCaption As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblChequeCaption As DataDynamics.ActiveReports.Label
     Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCurrency As DataDynamics.ActiveReports.Label
     Friend WithEvents lblPaidBy As DataDynamics.ActiveReports.Label
@@ -145,6 +147,8 @@ Partial Public Class arCashReceiptTaxA5
     Friend WithEvents picStamp As DataDynamics.ActiveReports.Picture
     Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtBalance As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtBank As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtChequeNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCustomer As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtDiscountAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtNetAmount As DataDynamics.ActiveReports.TextBox
@@ -182,6 +186,10 @@ Partial Public Class arCashReceiptTaxA5
         Me.lblDate = New DataDynamics.ActiveReports.Label()
         Me.lblPaidBy = New DataDynamics.ActiveReports.Label()
         Me.lblChequeDate = New DataDynamics.ActiveReports.Label()
+        Me.txtBank = New DataDynamics.ActiveReports.TextBox()
+        Me.txtChequeNumber = New DataDynamics.ActiveReports.TextBox()
+        Me.lblBankCaption = New DataDynamics.ActiveReports.Label()
+        Me.lblChequeCaption = New DataDynamics.ActiveReports.Label()
         Me.lblEmpresa = New DataDynamics.ActiveReports.Label()
         Me.lblTitulo = New DataDynamics.ActiveReports.Label()
         Me.txtEmpresa = New DataDynamics.ActiveReports.TextBox()
@@ -201,8 +209,8 @@ Partial Public Class arCashReceiptTaxA5
         '
         'PageHeaderSection
         '
-        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtCustomer, Me.txtNetAmount, Me.txtDiscountAmount, Me.txtBalance, Me.txtTaxAmount, Me.txtOtherTaxAmount, Me.txtTotal, Me.txtAmountInWords, Me.txtNotes, Me.txtRemarks, Me.txtDiscount, Me.lblCurrency, Me.lblTaxCaption1, Me.lblTaxCaption2, Me.lblTaxCaption3, Me.lblTaxCaption4, Me.txtReference, Me.picLogo, Me.picStamp, Me.lblDate, Me.lblPaidBy, Me.lblChequeDate})
-        Me.PageHeaderSection.Height = 1.76!
+        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtCustomer, Me.txtNetAmount, Me.txtDiscountAmount, Me.txtBalance, Me.txtTaxAmount, Me.txtOtherTaxAmount, Me.txtTotal, Me.txtAmountInWords, Me.txtNotes, Me.txtRemarks, Me.txtDiscount, Me.lblCurrency, Me.lblTaxCaption1, Me.lblTaxCaption2, Me.lblTaxCaption3, Me.lblTaxCaption4, Me.txtReference, Me.picLogo, Me.picStamp, Me.lblDate, Me.lblPaidBy, Me.lblChequeDate, Me.txtBank, Me.txtChequeNumber, Me.lblBankCaption, Me.lblChequeCaption})
+        Me.PageHeaderSection.Height = 1.98!
         Me.PageHeaderSection.Name = "PageHeaderSection"
         Me.txtCustomer.Name = "txtCustomer"
         Me.txtCustomer.Left = 0.00!
@@ -314,6 +322,26 @@ Partial Public Class arCashReceiptTaxA5
         Me.lblChequeDate.Top = 1.54!
         Me.lblChequeDate.Width = 2.40!
         Me.lblChequeDate.Height = 0.2!
+        Me.txtBank.Name = "txtBank"
+        Me.txtBank.Left = 2.50!
+        Me.txtBank.Top = 1.54!
+        Me.txtBank.Width = 2.40!
+        Me.txtBank.Height = 0.2!
+        Me.txtChequeNumber.Name = "txtChequeNumber"
+        Me.txtChequeNumber.Left = 5.00!
+        Me.txtChequeNumber.Top = 1.54!
+        Me.txtChequeNumber.Width = 2.40!
+        Me.txtChequeNumber.Height = 0.2!
+        Me.lblBankCaption.Name = "lblBankCaption"
+        Me.lblBankCaption.Left = 0.00!
+        Me.lblBankCaption.Top = 1.76!
+        Me.lblBankCaption.Width = 2.40!
+        Me.lblBankCaption.Height = 0.2!
+        Me.lblChequeCaption.Name = "lblChequeCaption"
+        Me.lblChequeCaption.Left = 2.50!
+        Me.lblChequeCaption.Top = 1.76!
+        Me.lblChequeCaption.Width = 2.40!
+        Me.lblChequeCaption.Height = 0.2!
         '
         'DetailSection
         '
