@@ -7,6 +7,8 @@ Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits System.Windows.Forms.Form
+
+        Public ReadOnly Property Appearance As New Global.DevExpress.Utils.AppearanceObject
     End Class
 
     Public NotInheritable Class XtraMessageBox
@@ -74,6 +76,16 @@ Namespace DevExpress.XtraEditors
             DropDownStyle = ComboBoxStyle.DropDownList
             Properties = New RepositoryItemLookUpEdit(Me)
         End Sub
+
+        ''' <summary>The same setting as Properties.ReadOnly.</summary>
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return Properties.ReadOnly
+            End Get
+            Set(ByVal value As Boolean)
+                Properties.ReadOnly = value
+            End Set
+        End Property
 
         Public Property EditValue As Object
             Get
