@@ -133,7 +133,7 @@ Partial Public Class frmCustomer
             If ans = ConstantTable.GetValue(39056) Then
                 cmd = DayHolder.Execute(StringTable2.GetString(74594), SlotHolder009.Execute(lngCoId))
                 If ZincHolder.Invoke(_dataBase, cmd) Then
-                    MeterHolder.Invoke(ReportContext.ActiveDocument.Text)
+                    MeterHolder.Invoke(ReportContext.ActiveDocument.MessageForm)
                 End If
                 ' After a confirmed attempt the controls are reset whether or not the command
                 ' reported success. If the user declines, the form is left unchanged.
