@@ -76,7 +76,7 @@ Partial Public Class frmCustomer
         End If
     End Sub
 
-    Private Sub HandleLoad(sender As Object, e As EventArgs)
+    Private Sub HandleLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The form opens with its button and field state set through the same calls used after a
         ' delete.
         SetControlsEnabled(ConstantTable.GetValue(38980) <> 0)

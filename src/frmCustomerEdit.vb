@@ -37,7 +37,7 @@ Partial Public Class frmCustomer
         End Select
     End Sub
 
-    Private Sub FormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ItemTextFont.Dispose()
         If VersionBooks Then
             cmdLastSearch.Enabled = False
