@@ -12,7 +12,7 @@ Partial Public Class arCashReceiptTaxA4
     ''' are filled only when a receipt number is present. Company name, customer, notes and payment
     ''' marks are filled in every case.
     ''' </summary>
-    Private Sub FillFromCashDetail(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub FillFromCashDetail(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles PageFooter1.Format
 
         ' With no receipt number the amount and concept fields are left blank, so the form prints
         ' as an empty template.
@@ -96,8 +96,8 @@ Partial Public Class arCashReceiptTaxA4
                 If RecordStore.Product.ShowTaxId Then
                     ' A blank tax id leaves the label as designed, even when showing it is
                     ' enabled.
-                    If Trim(RecordStore.Product.TaxId) <> "" Then
-                        Me.lblTaxId.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxId & StringTable2.GetString(24774)
+                    If Trim(RecordStore.Product.TaxNumber) <> "" Then
+                        Me.lblTaxId.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
                         Me.lblTaxId.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153720))
                     End If
                 End If

@@ -8,8 +8,7 @@ Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits System.Windows.Forms.Form
 
-        ''' <summary>The form's look settings; they keep their values and change nothing else.</summary>
-        Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
+        Public ReadOnly Property Appearance As New Global.DevExpress.Utils.AppearanceObject
     End Class
 
     Public NotInheritable Class XtraMessageBox
