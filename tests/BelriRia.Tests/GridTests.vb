@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports Support
 
 ''' <summary>
-''' clsDataBase binding the rows of a query to a grid, with the database in a file of its own.
+''' clsDataBase binding the rows a data reader reads to a grid, with the database in a file of its own.
 ''' </summary>
 Public Class GridTests
     Implements IDisposable
@@ -21,7 +21,7 @@ Public Class GridTests
     End Sub
 
     <Fact>
-    Public Sub DataSetBoundShowsTheSelectedRowsInTheGrid()
+    Public Sub DataReaderBoundShowsTheSelectedRowsInTheGrid()
         Dim db As New clsDataBase()
         db.DoSQL("CREATE TABLE Customer (CustomerID INTEGER, CustomerName TEXT)")
         db.DoSQL("INSERT INTO Customer VALUES (1, 'Anna')")
@@ -29,7 +29,7 @@ Public Class GridTests
         db.DoSQL("INSERT INTO Customer VALUES (3, 'Cleo')")
         Dim grid As New GridControl()
 
-        Assert.Equal(2L, db.DataSetBound("SELECT * FROM Customer WHERE CustomerID > 1 ORDER BY CustomerID", "Customer", grid))
+        Assert.Equal(2L, db.DataReaderBound("SELECT * FROM Customer WHERE CustomerID > 1 ORDER BY CustomerID", "Customer", grid))
 
         Dim view = DirectCast(grid.MainView, GridView)
         Assert.Equal(2, view.RowCount)
