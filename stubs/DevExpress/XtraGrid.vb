@@ -220,6 +220,7 @@ Namespace DevExpress.XtraGrid
             If value Is Nothing Then Return String.Empty
             If String.IsNullOrEmpty(DisplayFormat) Then Return Convert.ToString(value)
             Try
+                If Not DisplayFormat.Contains("{") AndAlso TypeOf value Is IFormattable Then Return DirectCast(value, IFormattable).ToString(DisplayFormat, Nothing)
                 Return String.Format(DisplayFormat, value)
             Catch ex As FormatException
                 Return Convert.ToString(value)
