@@ -3,7 +3,8 @@ Imports Support
 Partial Public Class frmCashDetail
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private _dataBase As clsDataBase
+    Private _dataBase As New clsDataBase
+    Private _comboBoxData As New clsComboBoxData
 
     ''' <summary>
     ''' Fills the cash detail text box for the current product. One query gives the display

@@ -11,7 +11,7 @@ Partial Class frmCashDetail
     ''' ReadDouble (10528 then 10536), so any read added later needs its own slot.
     ''' </summary>
     Private Sub InitializeDetailGrid()
-        Dim grid As DataGridViewX = Me.dgv
+        Dim grid As DataGridViewX = Me.DetailGrid
         Dim column1, column2 As DataGridViewTextBoxColumn
         Dim column11, column12, column13 As DataGridViewDoubleInputColumn
         Dim column14, column3 As DataGridViewTextBoxColumn
@@ -39,9 +39,9 @@ Partial Class frmCashDetail
         IbexHolder.Run(grid, CType(ResourceReader.ReadInt32(10428), DataGridViewColumnHeadersHeightSizeMode))
         Holder20.Run(grid, CType(ResourceReader.ReadInt32(10432), DataGridViewAutoSizeColumnsMode))
         SlotHolder089.Run(grid)
-        SummaryPanel.Run(ShipmentHolder.Run(grid), SelfHolder082.Create())
+        Support.SummaryPanel.Run(ShipmentHolder.Run(grid), SelfHolder082.Create())
         Dim headerStyle As DataGridViewCellStyle = ShiftReports.Run(grid)
-        SummaryPanel.Run(headerStyle, SlotHolder108.Create())
+        Support.SummaryPanel.Run(headerStyle, SlotHolder108.Create())
         ShippingRates.Run(headerStyle, GiftWrapOptions.Create())
         OnyxHolder.Run(headerStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(10436), CType(ResourceReader.ReadInt32(10440), FontStyle)))
         Holder1272.Run(SlotHolder011.Run(grid), Color.Empty)
@@ -64,7 +64,7 @@ Partial Class frmCashDetail
         column13 = Holder129.Create()
         column14 = SlotHolder105.Create()
 
-        Dim columns As DataGridViewColumnCollection = EquipmentHolder.Run(Me.dgv)
+        Dim columns As DataGridViewColumnCollection = EquipmentHolder.Run(Me.DetailGrid)
         ' The array length and every slot index are stored values, so column order follows the
         ' stored indices rather than the variable numbers. If two indices are equal, the later
         ' column overwrites the earlier one. An index at or past the stored length throws

@@ -25,4 +25,728 @@ Partial Class frmCashDetail
     Friend WithEvents ChangeLabel As System.Windows.Forms.Label
     Friend WithEvents ChangeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents NoteTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cboCashType As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCashYear As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCashier As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCurrency As System.Windows.Forms.ComboBox
+    Friend WithEvents cboPeriod As System.Windows.Forms.ComboBox
+    Friend WithEvents cboShift As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbName As System.Windows.Forms.ComboBox
+    Friend WithEvents chkAmountDiscount As System.Windows.Forms.CheckBox
+    Friend WithEvents chkByBalance As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCashClosed As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCashPrinted As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDetail As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDiscAmount As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMode As System.Windows.Forms.CheckBox
+    Friend WithEvents chkOption As System.Windows.Forms.CheckBox
+    Friend WithEvents chkStatus As System.Windows.Forms.CheckBox
+    Friend WithEvents dtpCashDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpEntryDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpEntryTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblTotal As System.Windows.Forms.Label
+    Friend WithEvents lblTotalAmount As System.Windows.Forms.Label
+    Friend WithEvents optBankTransaction As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtCustomer As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtSupplier As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoOption1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoOption2 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtAccount As System.Windows.Forms.TextBox
+    Friend WithEvents txtAdjustment As System.Windows.Forms.TextBox
+    Friend WithEvents txtAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtBalance As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashClosing As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashComments As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashDescription As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashDetail As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashIn As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashNumber As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashOpening As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashOut As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashPeriod As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashReference As System.Windows.Forms.TextBox
+    Friend WithEvents txtClosingCash As System.Windows.Forms.TextBox
+    Friend WithEvents txtCurrencyRate As System.Windows.Forms.TextBox
+    Friend WithEvents txtDecimals As System.Windows.Forms.TextBox
+    Friend WithEvents txtDescription As System.Windows.Forms.TextBox
+    Friend WithEvents txtDifference As System.Windows.Forms.TextBox
+    Friend WithEvents txtDiscount As System.Windows.Forms.TextBox
+    Friend WithEvents txtItemCode As System.Windows.Forms.TextBox
+    Friend WithEvents txtNote1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtNote2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOpeningCash As System.Windows.Forms.TextBox
+    Friend WithEvents txtPercent As System.Windows.Forms.TextBox
+    Friend WithEvents txtQuantity As System.Windows.Forms.TextBox
+    Friend WithEvents txtRate As System.Windows.Forms.TextBox
+    Friend WithEvents txtRateAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtRateNew As System.Windows.Forms.TextBox
+    Friend WithEvents txtRemarks As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalAmount_Balance As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalAmount_Credit As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalAmount_Grand As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalDeduction As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.DetailGrid = New DevComponents.DotNetBar.Controls.DataGridViewX()
+        Me.LayoutPanel = New System.Windows.Forms.TableLayoutPanel()
+        Me.txtAccount = New System.Windows.Forms.TextBox()
+        Me.txtAdjustment = New System.Windows.Forms.TextBox()
+        Me.txtAmount = New System.Windows.Forms.TextBox()
+        Me.txtBalance = New System.Windows.Forms.TextBox()
+        Me.txtCashClosing = New System.Windows.Forms.TextBox()
+        Me.txtCashComments = New System.Windows.Forms.TextBox()
+        Me.txtCashDescription = New System.Windows.Forms.TextBox()
+        Me.txtCashDetail = New System.Windows.Forms.TextBox()
+        Me.txtCashIn = New System.Windows.Forms.TextBox()
+        Me.txtCashNumber = New System.Windows.Forms.TextBox()
+        Me.txtCashOpening = New System.Windows.Forms.TextBox()
+        Me.txtCashOut = New System.Windows.Forms.TextBox()
+        Me.txtCashPeriod = New System.Windows.Forms.TextBox()
+        Me.txtCashReference = New System.Windows.Forms.TextBox()
+        Me.txtClosingCash = New System.Windows.Forms.TextBox()
+        Me.txtCurrencyRate = New System.Windows.Forms.TextBox()
+        Me.txtDecimals = New System.Windows.Forms.TextBox()
+        Me.txtDescription = New System.Windows.Forms.TextBox()
+        Me.txtDifference = New System.Windows.Forms.TextBox()
+        Me.txtDiscount = New System.Windows.Forms.TextBox()
+        Me.txtItemCode = New System.Windows.Forms.TextBox()
+        Me.txtNote1 = New System.Windows.Forms.TextBox()
+        Me.txtNote2 = New System.Windows.Forms.TextBox()
+        Me.txtOpeningCash = New System.Windows.Forms.TextBox()
+        Me.txtPercent = New System.Windows.Forms.TextBox()
+        Me.txtQuantity = New System.Windows.Forms.TextBox()
+        Me.txtRate = New System.Windows.Forms.TextBox()
+        Me.txtRateAmount = New System.Windows.Forms.TextBox()
+        Me.txtRateNew = New System.Windows.Forms.TextBox()
+        Me.txtRemarks = New System.Windows.Forms.TextBox()
+        Me.txtTotalAmount = New System.Windows.Forms.TextBox()
+        Me.txtTotalAmount_Balance = New System.Windows.Forms.TextBox()
+        Me.txtTotalAmount_Credit = New System.Windows.Forms.TextBox()
+        Me.txtTotalAmount_Grand = New System.Windows.Forms.TextBox()
+        Me.txtTotalDeduction = New System.Windows.Forms.TextBox()
+        Me.txtItemCount = New System.Windows.Forms.TextBox()
+        Me.txtGrossAmount = New System.Windows.Forms.TextBox()
+        Me.txtDiscountAmount = New System.Windows.Forms.TextBox()
+        Me.txtCashDiscountPercent = New System.Windows.Forms.TextBox()
+        Me.txtCashDiscountAmount = New System.Windows.Forms.TextBox()
+        Me.txtVatAmount = New System.Windows.Forms.TextBox()
+        Me.txtNetAmount = New System.Windows.Forms.TextBox()
+        Me.txtVatPercent = New System.Windows.Forms.TextBox()
+        Me.ChangeTextBox = New System.Windows.Forms.TextBox()
+        Me.dtpCashDate = New System.Windows.Forms.DateTimePicker()
+        Me.dtpEntryDate = New System.Windows.Forms.DateTimePicker()
+        Me.dtpEntryTime = New System.Windows.Forms.DateTimePicker()
+        Me.cboCashType = New System.Windows.Forms.ComboBox()
+        Me.cboCashYear = New System.Windows.Forms.ComboBox()
+        Me.cboCashier = New System.Windows.Forms.ComboBox()
+        Me.cboCurrency = New System.Windows.Forms.ComboBox()
+        Me.cboPeriod = New System.Windows.Forms.ComboBox()
+        Me.cboShift = New System.Windows.Forms.ComboBox()
+        Me.cmbName = New System.Windows.Forms.ComboBox()
+        Me.cmbVatType = New System.Windows.Forms.ComboBox()
+        Me.chkAmountDiscount = New System.Windows.Forms.CheckBox()
+        Me.chkByBalance = New System.Windows.Forms.CheckBox()
+        Me.chkCashClosed = New System.Windows.Forms.CheckBox()
+        Me.chkCashPrinted = New System.Windows.Forms.CheckBox()
+        Me.chkDetail = New System.Windows.Forms.CheckBox()
+        Me.chkDiscAmount = New System.Windows.Forms.CheckBox()
+        Me.chkMode = New System.Windows.Forms.CheckBox()
+        Me.chkOption = New System.Windows.Forms.CheckBox()
+        Me.chkStatus = New System.Windows.Forms.CheckBox()
+        Me.chkItemDiscount = New System.Windows.Forms.CheckBox()
+        Me.optBankTransaction = New System.Windows.Forms.RadioButton()
+        Me.rbtCustomer = New System.Windows.Forms.RadioButton()
+        Me.rbtSupplier = New System.Windows.Forms.RadioButton()
+        Me.rdoOption1 = New System.Windows.Forms.RadioButton()
+        Me.rdoOption2 = New System.Windows.Forms.RadioButton()
+        Me.lblTotal = New System.Windows.Forms.Label()
+        Me.lblTotalAmount = New System.Windows.Forms.Label()
+        Me.lblNetAmount = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        CType(Me.DetailGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.LayoutPanel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'DetailGrid
+        '
+        Me.DetailGrid.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DetailGrid.Name = "DetailGrid"
+        Me.DetailGrid.TabIndex = 1
+        '
+        'LayoutPanel
+        '
+        Me.LayoutPanel.AutoSize = True
+        Me.LayoutPanel.ColumnCount = 8
+        Me.LayoutPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.LayoutPanel.Name = "LayoutPanel"
+        Me.LayoutPanel.TabIndex = 0
+        Me.LayoutPanel.Controls.Add(Me.txtAccount)
+        Me.LayoutPanel.Controls.Add(Me.txtAdjustment)
+        Me.LayoutPanel.Controls.Add(Me.txtAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtBalance)
+        Me.LayoutPanel.Controls.Add(Me.txtCashClosing)
+        Me.LayoutPanel.Controls.Add(Me.txtCashComments)
+        Me.LayoutPanel.Controls.Add(Me.txtCashDescription)
+        Me.LayoutPanel.Controls.Add(Me.txtCashDetail)
+        Me.LayoutPanel.Controls.Add(Me.txtCashIn)
+        Me.LayoutPanel.Controls.Add(Me.txtCashNumber)
+        Me.LayoutPanel.Controls.Add(Me.txtCashOpening)
+        Me.LayoutPanel.Controls.Add(Me.txtCashOut)
+        Me.LayoutPanel.Controls.Add(Me.txtCashPeriod)
+        Me.LayoutPanel.Controls.Add(Me.txtCashReference)
+        Me.LayoutPanel.Controls.Add(Me.txtClosingCash)
+        Me.LayoutPanel.Controls.Add(Me.txtCurrencyRate)
+        Me.LayoutPanel.Controls.Add(Me.txtDecimals)
+        Me.LayoutPanel.Controls.Add(Me.txtDescription)
+        Me.LayoutPanel.Controls.Add(Me.txtDifference)
+        Me.LayoutPanel.Controls.Add(Me.txtDiscount)
+        Me.LayoutPanel.Controls.Add(Me.txtItemCode)
+        Me.LayoutPanel.Controls.Add(Me.txtNote1)
+        Me.LayoutPanel.Controls.Add(Me.txtNote2)
+        Me.LayoutPanel.Controls.Add(Me.txtOpeningCash)
+        Me.LayoutPanel.Controls.Add(Me.txtPercent)
+        Me.LayoutPanel.Controls.Add(Me.txtQuantity)
+        Me.LayoutPanel.Controls.Add(Me.txtRate)
+        Me.LayoutPanel.Controls.Add(Me.txtRateAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtRateNew)
+        Me.LayoutPanel.Controls.Add(Me.txtRemarks)
+        Me.LayoutPanel.Controls.Add(Me.txtTotalAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtTotalAmount_Balance)
+        Me.LayoutPanel.Controls.Add(Me.txtTotalAmount_Credit)
+        Me.LayoutPanel.Controls.Add(Me.txtTotalAmount_Grand)
+        Me.LayoutPanel.Controls.Add(Me.txtTotalDeduction)
+        Me.LayoutPanel.Controls.Add(Me.txtItemCount)
+        Me.LayoutPanel.Controls.Add(Me.txtGrossAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtDiscountAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtCashDiscountPercent)
+        Me.LayoutPanel.Controls.Add(Me.txtCashDiscountAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtVatAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtNetAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtVatPercent)
+        Me.LayoutPanel.Controls.Add(Me.ChangeTextBox)
+        Me.LayoutPanel.Controls.Add(Me.dtpCashDate)
+        Me.LayoutPanel.Controls.Add(Me.dtpEntryDate)
+        Me.LayoutPanel.Controls.Add(Me.dtpEntryTime)
+        Me.LayoutPanel.Controls.Add(Me.cboCashType)
+        Me.LayoutPanel.Controls.Add(Me.cboCashYear)
+        Me.LayoutPanel.Controls.Add(Me.cboCashier)
+        Me.LayoutPanel.Controls.Add(Me.cboCurrency)
+        Me.LayoutPanel.Controls.Add(Me.cboPeriod)
+        Me.LayoutPanel.Controls.Add(Me.cboShift)
+        Me.LayoutPanel.Controls.Add(Me.cmbName)
+        Me.LayoutPanel.Controls.Add(Me.cmbVatType)
+        Me.LayoutPanel.Controls.Add(Me.chkAmountDiscount)
+        Me.LayoutPanel.Controls.Add(Me.chkByBalance)
+        Me.LayoutPanel.Controls.Add(Me.chkCashClosed)
+        Me.LayoutPanel.Controls.Add(Me.chkCashPrinted)
+        Me.LayoutPanel.Controls.Add(Me.chkDetail)
+        Me.LayoutPanel.Controls.Add(Me.chkDiscAmount)
+        Me.LayoutPanel.Controls.Add(Me.chkMode)
+        Me.LayoutPanel.Controls.Add(Me.chkOption)
+        Me.LayoutPanel.Controls.Add(Me.chkStatus)
+        Me.LayoutPanel.Controls.Add(Me.chkItemDiscount)
+        Me.LayoutPanel.Controls.Add(Me.optBankTransaction)
+        Me.LayoutPanel.Controls.Add(Me.rbtCustomer)
+        Me.LayoutPanel.Controls.Add(Me.rbtSupplier)
+        Me.LayoutPanel.Controls.Add(Me.rdoOption1)
+        Me.LayoutPanel.Controls.Add(Me.rdoOption2)
+        Me.LayoutPanel.Controls.Add(Me.lblTotal)
+        Me.LayoutPanel.Controls.Add(Me.lblTotalAmount)
+        Me.LayoutPanel.Controls.Add(Me.lblNetAmount)
+        Me.LayoutPanel.Controls.Add(Me.Panel1)
+        Me.LayoutPanel.Controls.Add(Me.Panel2)
+        '
+        'txtAccount
+        '
+        Me.txtAccount.Size = New System.Drawing.Size(110, 20)
+        Me.txtAccount.Name = "txtAccount"
+        Me.txtAccount.TabIndex = 0
+        '
+        'txtAdjustment
+        '
+        Me.txtAdjustment.Size = New System.Drawing.Size(110, 20)
+        Me.txtAdjustment.Name = "txtAdjustment"
+        Me.txtAdjustment.TabIndex = 1
+        '
+        'txtAmount
+        '
+        Me.txtAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtAmount.Name = "txtAmount"
+        Me.txtAmount.TabIndex = 2
+        '
+        'txtBalance
+        '
+        Me.txtBalance.Size = New System.Drawing.Size(110, 20)
+        Me.txtBalance.Name = "txtBalance"
+        Me.txtBalance.TabIndex = 3
+        '
+        'txtCashClosing
+        '
+        Me.txtCashClosing.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashClosing.Name = "txtCashClosing"
+        Me.txtCashClosing.TabIndex = 4
+        '
+        'txtCashComments
+        '
+        Me.txtCashComments.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashComments.Name = "txtCashComments"
+        Me.txtCashComments.TabIndex = 5
+        '
+        'txtCashDescription
+        '
+        Me.txtCashDescription.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashDescription.Name = "txtCashDescription"
+        Me.txtCashDescription.TabIndex = 6
+        '
+        'txtCashDetail
+        '
+        Me.txtCashDetail.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashDetail.Name = "txtCashDetail"
+        Me.txtCashDetail.TabIndex = 7
+        '
+        'txtCashIn
+        '
+        Me.txtCashIn.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashIn.Name = "txtCashIn"
+        Me.txtCashIn.TabIndex = 8
+        '
+        'txtCashNumber
+        '
+        Me.txtCashNumber.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashNumber.Name = "txtCashNumber"
+        Me.txtCashNumber.TabIndex = 9
+        '
+        'txtCashOpening
+        '
+        Me.txtCashOpening.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashOpening.Name = "txtCashOpening"
+        Me.txtCashOpening.TabIndex = 10
+        '
+        'txtCashOut
+        '
+        Me.txtCashOut.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashOut.Name = "txtCashOut"
+        Me.txtCashOut.TabIndex = 11
+        '
+        'txtCashPeriod
+        '
+        Me.txtCashPeriod.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashPeriod.Name = "txtCashPeriod"
+        Me.txtCashPeriod.TabIndex = 12
+        '
+        'txtCashReference
+        '
+        Me.txtCashReference.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashReference.Name = "txtCashReference"
+        Me.txtCashReference.TabIndex = 13
+        '
+        'txtClosingCash
+        '
+        Me.txtClosingCash.Size = New System.Drawing.Size(110, 20)
+        Me.txtClosingCash.Name = "txtClosingCash"
+        Me.txtClosingCash.TabIndex = 14
+        '
+        'txtCurrencyRate
+        '
+        Me.txtCurrencyRate.Size = New System.Drawing.Size(110, 20)
+        Me.txtCurrencyRate.Name = "txtCurrencyRate"
+        Me.txtCurrencyRate.TabIndex = 15
+        '
+        'txtDecimals
+        '
+        Me.txtDecimals.Size = New System.Drawing.Size(110, 20)
+        Me.txtDecimals.Name = "txtDecimals"
+        Me.txtDecimals.TabIndex = 16
+        '
+        'txtDescription
+        '
+        Me.txtDescription.Size = New System.Drawing.Size(110, 20)
+        Me.txtDescription.Name = "txtDescription"
+        Me.txtDescription.TabIndex = 17
+        '
+        'txtDifference
+        '
+        Me.txtDifference.Size = New System.Drawing.Size(110, 20)
+        Me.txtDifference.Name = "txtDifference"
+        Me.txtDifference.TabIndex = 18
+        '
+        'txtDiscount
+        '
+        Me.txtDiscount.Size = New System.Drawing.Size(110, 20)
+        Me.txtDiscount.Name = "txtDiscount"
+        Me.txtDiscount.TabIndex = 19
+        '
+        'txtItemCode
+        '
+        Me.txtItemCode.Size = New System.Drawing.Size(110, 20)
+        Me.txtItemCode.Name = "txtItemCode"
+        Me.txtItemCode.TabIndex = 20
+        '
+        'txtNote1
+        '
+        Me.txtNote1.Size = New System.Drawing.Size(110, 20)
+        Me.txtNote1.Name = "txtNote1"
+        Me.txtNote1.TabIndex = 21
+        '
+        'txtNote2
+        '
+        Me.txtNote2.Size = New System.Drawing.Size(110, 20)
+        Me.txtNote2.Name = "txtNote2"
+        Me.txtNote2.TabIndex = 22
+        '
+        'txtOpeningCash
+        '
+        Me.txtOpeningCash.Size = New System.Drawing.Size(110, 20)
+        Me.txtOpeningCash.Name = "txtOpeningCash"
+        Me.txtOpeningCash.TabIndex = 23
+        '
+        'txtPercent
+        '
+        Me.txtPercent.Size = New System.Drawing.Size(110, 20)
+        Me.txtPercent.Name = "txtPercent"
+        Me.txtPercent.TabIndex = 24
+        '
+        'txtQuantity
+        '
+        Me.txtQuantity.Size = New System.Drawing.Size(110, 20)
+        Me.txtQuantity.Name = "txtQuantity"
+        Me.txtQuantity.TabIndex = 25
+        '
+        'txtRate
+        '
+        Me.txtRate.Size = New System.Drawing.Size(110, 20)
+        Me.txtRate.Name = "txtRate"
+        Me.txtRate.TabIndex = 26
+        '
+        'txtRateAmount
+        '
+        Me.txtRateAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtRateAmount.Name = "txtRateAmount"
+        Me.txtRateAmount.TabIndex = 27
+        '
+        'txtRateNew
+        '
+        Me.txtRateNew.Size = New System.Drawing.Size(110, 20)
+        Me.txtRateNew.Name = "txtRateNew"
+        Me.txtRateNew.TabIndex = 28
+        '
+        'txtRemarks
+        '
+        Me.txtRemarks.Size = New System.Drawing.Size(110, 20)
+        Me.txtRemarks.Name = "txtRemarks"
+        Me.txtRemarks.TabIndex = 29
+        '
+        'txtTotalAmount
+        '
+        Me.txtTotalAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtTotalAmount.Name = "txtTotalAmount"
+        Me.txtTotalAmount.TabIndex = 30
+        '
+        'txtTotalAmount_Balance
+        '
+        Me.txtTotalAmount_Balance.Size = New System.Drawing.Size(110, 20)
+        Me.txtTotalAmount_Balance.Name = "txtTotalAmount_Balance"
+        Me.txtTotalAmount_Balance.TabIndex = 31
+        '
+        'txtTotalAmount_Credit
+        '
+        Me.txtTotalAmount_Credit.Size = New System.Drawing.Size(110, 20)
+        Me.txtTotalAmount_Credit.Name = "txtTotalAmount_Credit"
+        Me.txtTotalAmount_Credit.TabIndex = 32
+        '
+        'txtTotalAmount_Grand
+        '
+        Me.txtTotalAmount_Grand.Size = New System.Drawing.Size(110, 20)
+        Me.txtTotalAmount_Grand.Name = "txtTotalAmount_Grand"
+        Me.txtTotalAmount_Grand.TabIndex = 33
+        '
+        'txtTotalDeduction
+        '
+        Me.txtTotalDeduction.Size = New System.Drawing.Size(110, 20)
+        Me.txtTotalDeduction.Name = "txtTotalDeduction"
+        Me.txtTotalDeduction.TabIndex = 34
+        '
+        'txtItemCount
+        '
+        Me.txtItemCount.Size = New System.Drawing.Size(110, 20)
+        Me.txtItemCount.Name = "txtItemCount"
+        Me.txtItemCount.TabIndex = 35
+        '
+        'txtGrossAmount
+        '
+        Me.txtGrossAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtGrossAmount.Name = "txtGrossAmount"
+        Me.txtGrossAmount.TabIndex = 36
+        '
+        'txtDiscountAmount
+        '
+        Me.txtDiscountAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtDiscountAmount.Name = "txtDiscountAmount"
+        Me.txtDiscountAmount.TabIndex = 37
+        '
+        'txtCashDiscountPercent
+        '
+        Me.txtCashDiscountPercent.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashDiscountPercent.Name = "txtCashDiscountPercent"
+        Me.txtCashDiscountPercent.TabIndex = 38
+        '
+        'txtCashDiscountAmount
+        '
+        Me.txtCashDiscountAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtCashDiscountAmount.Name = "txtCashDiscountAmount"
+        Me.txtCashDiscountAmount.TabIndex = 39
+        '
+        'txtVatAmount
+        '
+        Me.txtVatAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtVatAmount.Name = "txtVatAmount"
+        Me.txtVatAmount.TabIndex = 40
+        '
+        'txtNetAmount
+        '
+        Me.txtNetAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtNetAmount.Name = "txtNetAmount"
+        Me.txtNetAmount.TabIndex = 41
+        '
+        'txtVatPercent
+        '
+        Me.txtVatPercent.Size = New System.Drawing.Size(110, 20)
+        Me.txtVatPercent.Name = "txtVatPercent"
+        Me.txtVatPercent.TabIndex = 42
+        '
+        'ChangeTextBox
+        '
+        Me.ChangeTextBox.Size = New System.Drawing.Size(110, 20)
+        Me.ChangeTextBox.Name = "ChangeTextBox"
+        Me.ChangeTextBox.TabIndex = 43
+        '
+        'dtpCashDate
+        '
+        Me.dtpCashDate.Size = New System.Drawing.Size(110, 20)
+        Me.dtpCashDate.Name = "dtpCashDate"
+        Me.dtpCashDate.TabIndex = 44
+        '
+        'dtpEntryDate
+        '
+        Me.dtpEntryDate.Size = New System.Drawing.Size(110, 20)
+        Me.dtpEntryDate.Name = "dtpEntryDate"
+        Me.dtpEntryDate.TabIndex = 45
+        '
+        'dtpEntryTime
+        '
+        Me.dtpEntryTime.Size = New System.Drawing.Size(110, 20)
+        Me.dtpEntryTime.Name = "dtpEntryTime"
+        Me.dtpEntryTime.TabIndex = 46
+        '
+        'cboCashType
+        '
+        Me.cboCashType.Size = New System.Drawing.Size(110, 20)
+        Me.cboCashType.Name = "cboCashType"
+        Me.cboCashType.TabIndex = 47
+        '
+        'cboCashYear
+        '
+        Me.cboCashYear.Size = New System.Drawing.Size(110, 20)
+        Me.cboCashYear.Name = "cboCashYear"
+        Me.cboCashYear.TabIndex = 48
+        '
+        'cboCashier
+        '
+        Me.cboCashier.Size = New System.Drawing.Size(110, 20)
+        Me.cboCashier.Name = "cboCashier"
+        Me.cboCashier.TabIndex = 49
+        '
+        'cboCurrency
+        '
+        Me.cboCurrency.Size = New System.Drawing.Size(110, 20)
+        Me.cboCurrency.Name = "cboCurrency"
+        Me.cboCurrency.TabIndex = 50
+        '
+        'cboPeriod
+        '
+        Me.cboPeriod.Size = New System.Drawing.Size(110, 20)
+        Me.cboPeriod.Name = "cboPeriod"
+        Me.cboPeriod.TabIndex = 51
+        '
+        'cboShift
+        '
+        Me.cboShift.Size = New System.Drawing.Size(110, 20)
+        Me.cboShift.Name = "cboShift"
+        Me.cboShift.TabIndex = 52
+        '
+        'cmbName
+        '
+        Me.cmbName.Size = New System.Drawing.Size(110, 20)
+        Me.cmbName.Name = "cmbName"
+        Me.cmbName.TabIndex = 53
+        '
+        'cmbVatType
+        '
+        Me.cmbVatType.Size = New System.Drawing.Size(110, 20)
+        Me.cmbVatType.Name = "cmbVatType"
+        Me.cmbVatType.TabIndex = 54
+        '
+        'chkAmountDiscount
+        '
+        Me.chkAmountDiscount.AutoSize = True
+        Me.chkAmountDiscount.Text = "chkAmountDiscount"
+        Me.chkAmountDiscount.Name = "chkAmountDiscount"
+        Me.chkAmountDiscount.TabIndex = 55
+        '
+        'chkByBalance
+        '
+        Me.chkByBalance.AutoSize = True
+        Me.chkByBalance.Text = "chkByBalance"
+        Me.chkByBalance.Name = "chkByBalance"
+        Me.chkByBalance.TabIndex = 56
+        '
+        'chkCashClosed
+        '
+        Me.chkCashClosed.AutoSize = True
+        Me.chkCashClosed.Text = "chkCashClosed"
+        Me.chkCashClosed.Name = "chkCashClosed"
+        Me.chkCashClosed.TabIndex = 57
+        '
+        'chkCashPrinted
+        '
+        Me.chkCashPrinted.AutoSize = True
+        Me.chkCashPrinted.Text = "chkCashPrinted"
+        Me.chkCashPrinted.Name = "chkCashPrinted"
+        Me.chkCashPrinted.TabIndex = 58
+        '
+        'chkDetail
+        '
+        Me.chkDetail.AutoSize = True
+        Me.chkDetail.Text = "chkDetail"
+        Me.chkDetail.Name = "chkDetail"
+        Me.chkDetail.TabIndex = 59
+        '
+        'chkDiscAmount
+        '
+        Me.chkDiscAmount.AutoSize = True
+        Me.chkDiscAmount.Text = "chkDiscAmount"
+        Me.chkDiscAmount.Name = "chkDiscAmount"
+        Me.chkDiscAmount.TabIndex = 60
+        '
+        'chkMode
+        '
+        Me.chkMode.AutoSize = True
+        Me.chkMode.Text = "chkMode"
+        Me.chkMode.Name = "chkMode"
+        Me.chkMode.TabIndex = 61
+        '
+        'chkOption
+        '
+        Me.chkOption.AutoSize = True
+        Me.chkOption.Text = "chkOption"
+        Me.chkOption.Name = "chkOption"
+        Me.chkOption.TabIndex = 62
+        '
+        'chkStatus
+        '
+        Me.chkStatus.AutoSize = True
+        Me.chkStatus.Text = "chkStatus"
+        Me.chkStatus.Name = "chkStatus"
+        Me.chkStatus.TabIndex = 63
+        '
+        'chkItemDiscount
+        '
+        Me.chkItemDiscount.AutoSize = True
+        Me.chkItemDiscount.Text = "chkItemDiscount"
+        Me.chkItemDiscount.Name = "chkItemDiscount"
+        Me.chkItemDiscount.TabIndex = 64
+        '
+        'optBankTransaction
+        '
+        Me.optBankTransaction.AutoSize = True
+        Me.optBankTransaction.Text = "optBankTransaction"
+        Me.optBankTransaction.Name = "optBankTransaction"
+        Me.optBankTransaction.TabIndex = 65
+        '
+        'rbtCustomer
+        '
+        Me.rbtCustomer.AutoSize = True
+        Me.rbtCustomer.Text = "rbtCustomer"
+        Me.rbtCustomer.Name = "rbtCustomer"
+        Me.rbtCustomer.TabIndex = 66
+        '
+        'rbtSupplier
+        '
+        Me.rbtSupplier.AutoSize = True
+        Me.rbtSupplier.Text = "rbtSupplier"
+        Me.rbtSupplier.Name = "rbtSupplier"
+        Me.rbtSupplier.TabIndex = 67
+        '
+        'rdoOption1
+        '
+        Me.rdoOption1.AutoSize = True
+        Me.rdoOption1.Text = "rdoOption1"
+        Me.rdoOption1.Name = "rdoOption1"
+        Me.rdoOption1.TabIndex = 68
+        '
+        'rdoOption2
+        '
+        Me.rdoOption2.AutoSize = True
+        Me.rdoOption2.Text = "rdoOption2"
+        Me.rdoOption2.Name = "rdoOption2"
+        Me.rdoOption2.TabIndex = 69
+        '
+        'lblTotal
+        '
+        Me.lblTotal.AutoSize = True
+        Me.lblTotal.Text = "lblTotal"
+        Me.lblTotal.Name = "lblTotal"
+        Me.lblTotal.TabIndex = 70
+        '
+        'lblTotalAmount
+        '
+        Me.lblTotalAmount.AutoSize = True
+        Me.lblTotalAmount.Text = "lblTotalAmount"
+        Me.lblTotalAmount.Name = "lblTotalAmount"
+        Me.lblTotalAmount.TabIndex = 71
+        '
+        'lblNetAmount
+        '
+        Me.lblNetAmount.AutoSize = True
+        Me.lblNetAmount.Text = "lblNetAmount"
+        Me.lblNetAmount.Name = "lblNetAmount"
+        Me.lblNetAmount.TabIndex = 72
+        '
+        'Panel1
+        '
+        Me.Panel1.Size = New System.Drawing.Size(110, 20)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.TabIndex = 73
+        '
+        'Panel2
+        '
+        Me.Panel2.Size = New System.Drawing.Size(110, 20)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.TabIndex = 74
+        '
+        'frmCashDetail
+        '
+        Me.ClientSize = New System.Drawing.Size(1000, 640)
+        Me.Controls.Add(Me.DetailGrid)
+        Me.Controls.Add(Me.LayoutPanel)
+        Me.Name = "frmCashDetail"
+        CType(Me.DetailGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.LayoutPanel.ResumeLayout(False)
+        Me.LayoutPanel.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+    ''' <summary>
+    ''' InitializeComponent must run before any control field is used.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 End Class

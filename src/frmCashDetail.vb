@@ -28,7 +28,7 @@ Partial Public Class frmCashDetail
             Case Keys.F2
                 Call ValidateEntryCode("")
             Case Keys.F5
-                Call SaveCashDetailClick(sender, e)
+                Call BuildCashDetailReport()
             Case Keys.F7
                 Me.Close()
         End Select
@@ -44,7 +44,7 @@ Partial Public Class frmCashDetail
         ' Settings must be loaded before LastPosition is read and before PopulateCashDetail runs.
         Call DatabaseModule.LoadSettings()
         _flags = RecordStore.Product.LastPosition
-        Call PopulateCashDetail()
+        Call FillCashDetail()
         Panel1.Visible = False
         Panel2.Visible = False
         _hasPendingChanges = DatabaseModule.IsDataLoaded

@@ -32,6 +32,21 @@ Namespace Global.Support
 
         Public Structure SessionFlags
             Public Active As Integer
+            ''' <summary>The signed-in user's id, written into the cash records the user saves.</summary>
+            Public UserId As Integer
+        End Structure
+
+        ''' <summary>
+        ''' The program's stored defaults, read by the windows and reports; copied on assignment like
+        ''' Product.
+        ''' </summary>
+        Public Defaults As RecordStore.DefaultsRecord
+
+        Public Structure DefaultsRecord
+            ''' <summary>The company whose cash records the cash window numbers and saves.</summary>
+            Public CompanyId As Integer
+            ''' <summary>Above 0, a line added in the cash window goes to the slip totals at once.</summary>
+            Public PrintLevel As Integer
         End Structure
 
         Public Structure ReceiptRecord
@@ -112,6 +127,9 @@ Namespace Global.Support
             Public Sequence As Byte
             Public Count As Integer
             Public IsDeleted As Boolean
+            ''' <summary>The cash window's last position flags and its total calculation mode (0 to 3).</summary>
+            Public LastPosition As Byte
+            Public CalculationMode As Integer
             ''' <summary>
             ''' The settings row as DatabaseModule.LoadSettings reads it, one field per column in its order.
             ''' </summary>

@@ -9,6 +9,12 @@ Friend NotInheritable Class ReportContext
     Friend Shared ReadOnly ActiveDocument As New OpenWindows()
 
     Partial Friend NotInheritable Class OpenWindows
+        ''' <summary>
+        ''' The dialog window that a window opens next (Instance) and the document that a report reads
+        ''' (Current): each is Nothing until the program sets one.
+        ''' </summary>
+        Friend Property Instance As Form
+        Friend Property Current As Object
     End Class
 End Class
 End Namespace

@@ -1,0 +1,26 @@
+Namespace Global.Support
+Friend NotInheritable Class ModuleHolder
+    ''' <summary>
+    ''' Sets the control's text.
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal control As Control, ByVal text As String)
+        control.Text = text
+    End Sub
+
+    Friend Shared Sub Apply(ByVal control As Control, ByVal text As String)
+        Invoke(control, text)
+    End Sub
+
+    Friend Shared Sub Attach(ByVal control As Control, ByVal text As String)
+        Invoke(control, text)
+    End Sub
+
+    Friend Shared Sub Run(ByVal control As Control, ByVal text As String)
+        Invoke(control, text)
+    End Sub
+
+    Friend Shared Sub ca84f3509920f3e161260dfef03aade3a(ByVal control As Control, ByVal text As String)
+        Invoke(control, text)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,14 @@
+Namespace Global.Support
+Friend NotInheritable Class SlotHolder076
+    ''' <summary>
+    ''' Sets the column's Name, the key it is found by.
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal column As DataGridViewColumn, ByVal name As String)
+        column.Name = name
+    End Sub
+
+    Friend Shared Sub Run(ByVal column As DataGridViewColumn, ByVal name As String)
+        Invoke(column, name)
+    End Sub
+End Class
+End Namespace
