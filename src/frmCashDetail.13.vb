@@ -37,7 +37,7 @@ Partial Public Class frmCashDetail
         FormCloser.Invoke(Me)
     End Sub
 
-    Private Sub HandleCheckedChanged(sender As Object, e As EventArgs)
+    Private Sub HandleCheckedChanged(sender As Object, e As EventArgs) Handles optBankTransaction.CheckedChanged
         If BatchHolder2.Invoke(optBankTransaction) Then
             ' Each branch sets the same two grid columns, and each column's flag comes from its
             ' own stored value, four in total.
@@ -52,7 +52,7 @@ Partial Public Class frmCashDetail
         CalculateCashDetail()
     End Sub
 
-    Private Sub HandleAmountKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleAmountKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAmount.KeyPress
         ' This key test repeats in the Quantity, Rate, Discount, Tax and Description handlers,
         ' each with its own stored key code and flags. On a match the key gets one flag and
         ' SlotHolder130 is called. Any other key gets a different flag.
@@ -64,7 +64,7 @@ Partial Public Class frmCashDetail
         End If
     End Sub
 
-    Private Sub HandleQuantityKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleQuantityKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQuantity.KeyPress
         If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12972) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(12976) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
@@ -73,7 +73,7 @@ Partial Public Class frmCashDetail
         End If
     End Sub
 
-    Private Sub HandleRateKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleRateKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRate.KeyPress
         If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12984) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(12988) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
@@ -82,7 +82,7 @@ Partial Public Class frmCashDetail
         End If
     End Sub
 
-    Private Sub HandleDiscountKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleDiscountKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDiscount.KeyPress
         If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12996) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(13000) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
@@ -91,7 +91,7 @@ Partial Public Class frmCashDetail
         End If
     End Sub
 
-    Private Sub HandleTaxKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleTaxKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVatPercent.KeyPress
         If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13008) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(13012) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
@@ -104,12 +104,12 @@ Partial Public Class frmCashDetail
         StringDateHelpers.ClearInputLanguages()
     End Sub
 
-    Private Sub UpdateAmountDisplay(sender As Object, e As EventArgs)
+    Private Sub UpdateAmountDisplay(sender As Object, e As EventArgs) Handles txtRateNew.Leave
         ' An empty rate, or one that parses to zero, is written back as "0".
-        If (txtRateNew.Text = "") Or CDbl(txtRateNew.Text) = 0.0 Then txtRateNew.Text = CStr(0)
+        If (txtRateNew.Text = "") OrElse CDbl(txtRateNew.Text) = 0.0 Then txtRateNew.Text = CStr(0)
     End Sub
 
-    Private Sub HandleValueKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleValueKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRateNew.KeyPress
         ' The key code is read once into condition, and that same variable is then reused for two
         ' unrelated tests, so its meaning changes partway through the method.
         Dim condition As Boolean = InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13036)
@@ -139,7 +139,7 @@ Partial Public Class frmCashDetail
         StringDateHelpers.ClearInputLanguages()
     End Sub
 
-    Private Sub HandleDescriptionKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleDescriptionKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDescription.KeyPress
         If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13068) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(13072) <> 0)
             ' The quantity text is rewritten before CalculateCashDetail runs, so the recalculation
@@ -152,9 +152,9 @@ Partial Public Class frmCashDetail
         End If
     End Sub
 
-    Private Sub UpdateTotalDisplay(sender As Object, e As EventArgs)
+    Private Sub UpdateTotalDisplay(sender As Object, e As EventArgs) Handles txtQuantity.Leave
         ' An empty or zero quantity is replaced with 1. For example, "" or "0.00" becomes "1".
-        If (txtQuantity.Text = "") Or CDbl(txtQuantity.Text) = 0.0 Then txtQuantity.Text = CStr(1)
+        If (txtQuantity.Text = "") OrElse CDbl(txtQuantity.Text) = 0.0 Then txtQuantity.Text = CStr(1)
     End Sub
 
     Private Sub HandleRecalculateClick(sender As Object, e As EventArgs)
@@ -168,7 +168,7 @@ Partial Public Class frmCashDetail
         CalculateCashDetail()
     End Sub
 
-    Private Sub HandleAddClick2(sender As Object, e As EventArgs)
+    Private Sub HandleAddClick2(sender As Object, e As EventArgs) Handles chkDetail.CheckedChanged
         If BoolConverter.Invoke(chkDetail) Then
             MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(DetailGrid), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13116) <> 0)
         Else
@@ -181,7 +181,7 @@ Partial Public Class frmCashDetail
 
     End Sub
 
-    Private Sub HandleFormShown(sender As Object, e As EventArgs)
+    Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles Me.Shown
         ConfigureAutoComplete()
         Dim focused As Boolean = Holder043.Invoke(txtDescription)
     End Sub

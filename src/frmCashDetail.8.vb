@@ -22,7 +22,7 @@ Partial Public Class frmCashDetail
         txtItemCode.Focus()
     End Sub
 
-    Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
         ExTabItem.Close(Me)
     End Sub
@@ -31,7 +31,7 @@ Partial Public Class frmCashDetail
         StringDateHelpers.ClearInputLanguages()
     End Sub
 
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtItemCode.KeyDown
         ' frmProduct is the default form instance, so an already open lookup is brought forward
         ' instead of a new one being made.
         If Application.OpenForms.OfType(Of frmProduct)().Any Then frmProduct.Select()
@@ -64,7 +64,7 @@ Partial Public Class frmCashDetail
         End If
     End Sub
 
-    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtItemCode.KeyPress
         If Application.OpenForms.OfType(Of frmProduct)().Any Then frmProduct.Select()
         If Trim(txtItemCode.Text) = "" Or Val(Trim(SelfHolder007.Invoke(ReportExporter.Invoke(txtItemCode.Text)))) = ResourceReader.ReadDouble(11460) Then
         Else

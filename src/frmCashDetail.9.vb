@@ -18,7 +18,7 @@ Imports Support
 Partial Public Class frmCashDetail
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub RecalculateRowTotals(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub RecalculateRowTotals(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DetailGrid.CellEndEdit
         Dim amount, discount, amount3, discount4, amount4 As Double
         ' Cases are offsets from a base column index read at run time, so only offsets 0, 1, 3 and
         ' 4 trigger a recalculation; offset 2 and every other column leave the row unchanged.
@@ -68,7 +68,7 @@ Partial Public Class frmCashDetail
 
     End Sub
 
-    Private Sub HandleCellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub HandleCellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DetailGrid.CellClick
         Select Case e.ColumnIndex
             Case ResourceReader.ReadInt32(11680)
                 Me.ValidateEntryCode(DetailGrid.Columns(e.ColumnIndex).Name)

@@ -23,7 +23,7 @@ Partial Public Class frmCashDetail
     ''' F2 looks up, F5 saves and F7 closes; these fire from any child control only because
     ''' KeyPreview is set in the load handler.
     ''' </summary>
-    Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F2
                 Call ValidateEntryCode("")
@@ -34,7 +34,7 @@ Partial Public Class frmCashDetail
         End Select
     End Sub
 
-    Private Sub HandleFormLoad2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleFormLoad2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DevExpress.XtraEditors.WindowsFormsSettings.DefaultFont = New Font("", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Me.KeyPreview = True
         Me.MaximizeBox = False
@@ -56,7 +56,7 @@ Partial Public Class frmCashDetail
             Dim frmcshmain As frmCashMain = My.Forms.frmCashMain
             ' frmCashMain needs a focused row whose first column holds a numeric id, or the
             ' conversion throws.
-            _savedId = CLng(CStr(frmcshmain.GridView1.GetRowCellValue(frmcshmain.GridView1.FocusedRowHandle, frmcshmain.GridView1.Columns(0))))
+            _savedId = CLng(CStr(frmcshmain.GrdList.GetRowCellValue(frmcshmain.GrdList.FocusedRowHandle, frmcshmain.GrdList.Columns(0))))
             frmcshmain = Nothing
             Me.BringToFront()
         End If

@@ -45,7 +45,7 @@ Partial Public Class frmCashMain
 
         ' The shared connection is opened only when closed and is left open after reading.
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         If PostMode = 0 Then
             DatabaseModule.Command.Parameters.AddWithValue("@StoreID", CStr(RecordStore.Defaults.StoreID))
             DatabaseModule.Command.Parameters.AddWithValue("@StartTime", StringDateHelpers.FormatDateLong(DatabaseModule.StartTime))
@@ -82,17 +82,24 @@ Partial Public Class frmCashMain
         ' The count text changes width, so the period label is moved to stay 10 pixels to its
         ' right.
         lblPeriod.Left = lblRecordCount.Left + lblRecordCount.Width + 10
-        GridCashSOS.OptionsBehavior.Editable = False
+        GrdList.OptionsBehavior.Editable = False
         btnPrint.Enabled = True
 
         Return _cashTable
 
     End Function
 
-    Private Sub GridCashSOS_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' The Priority column's text for an order: the amount already paid on it.
+    ''' </summary>
+    Private Function GetPriority(ByVal paidAmount As Double) As String
+        Return CStr(paidAmount)
+    End Function
+
+    Private Sub GridCashSOS_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GrdList.DoubleClick
         Dim hitInfo As GridHitInfo
         Dim view As GridView
-        If TryCast(CTRLGridCashSales.MainView, GridView).RowCount = 0 Then
+        If TryCast(GrdData.MainView, GridView).RowCount = 0 Then
         Else
             '******************************** Get the cell that was selected **************************************************
             view = TryCast(sender, GridView)
@@ -104,14 +111,14 @@ Partial Public Class frmCashMain
 
             Try
                 ' _lastRecordCount holds the focused row's OrderID, not a count.
-                _lastRecordCount = CLng(GridCashSOS.GetRowCellValue(GridCashSOS.FocusedRowHandle, GridCashSOS.Columns("OrderID")))
+                _lastRecordCount = CLng(GrdList.GetRowCellValue(GrdList.FocusedRowHandle, GrdList.Columns("OrderID")))
                 ' Zero or negative ids open nothing.
                 If IsNothing(_lastRecordCount) Or (_lastRecordCount > 0) = False Then
                     Exit Sub
                 End If
 
                 DatabaseModule.IsExported = True
-                If TryCast(CTRLGridCashSales.MainView, GridView).RowCount = 0 Then
+                If TryCast(GrdData.MainView, GridView).RowCount = 0 Then
                     Exit Sub
                 End If
 

@@ -6,10 +6,10 @@ Partial Public Class frmCashMain
 #Region " Windows Form Designer generated code "
 
 #End Region
-    Private Sub FormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If DatabaseModule.IsLocked Then
-            GridBinder.Attach(GridCash, LoadCashItems(ResourceReader.ReadInt32(14516) <> 0, DatabaseModule.LongValue))
-            ConfigureGridColumns()
+            GridBinder.Attach(GrdData, LoadCashTable(ResourceReader.ReadInt32(14516) <> 0, DatabaseModule.LongValue))
+            ConfigureCashGrid()
             LayoutSaver.Attach(Me)
         End If
         DatabaseModule.LongValue = ResourceReader.ReadInt32(14520)
@@ -17,12 +17,12 @@ Partial Public Class frmCashMain
         DatabaseModule.IsLocked = ResourceReader.ReadInt32(14528) <> 0
     End Sub
 
-    Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         SlotHolder062.Attach(Me)
         XericHolder.Apply(Me)
     End Sub
 
-    Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim keyCode As System.Windows.Forms.Keys = PurchaseLedger.Attach(e)
         ' Keys are tested in a fixed order and the first match wins. If two read values were
         ' equal, only the earlier branch would ever run.
@@ -55,7 +55,7 @@ Partial Public Class frmCashMain
         End If
     End Sub
 
-    Private Sub InitializeLayout(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InitializeLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FuelHolder.Apply(LocaleHolder.Apply(StringTable2.GetString(538), ResourceReader.ReadSingle(14560), CType(ResourceReader.ReadInt32(14564), System.Drawing.FontStyle), CType(ResourceReader.ReadInt32(14568), System.Drawing.GraphicsUnit), CByte(ResourceReader.ReadInt32(14572))))
         Holder049.Attach(Me, ResourceReader.ReadInt32(14576) <> 0)
         VesperHolder.Attach(Me, ResourceReader.ReadInt32(14580) <> 0)
@@ -69,7 +69,7 @@ Partial Public Class frmCashMain
         AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(TxtSearch) + InstanceHolder021.Attach(TxtSearch) + ResourceReader.ReadInt32(14596))
         Holder043.Attach(TxtProduct)
         ' FormLoad also calls this when IsLocked is set.
-        ConfigureGridColumns()
+        ConfigureCashGrid()
         DiscountRule.Attach(LabelX1, YearEndHolder.Apply())
     End Sub
 

@@ -41,8 +41,29 @@ Partial Class frmCashMain
         Me.lbStoreCaption = New System.Windows.Forms.Label()
         Me.lbNote = New System.Windows.Forms.Label()
         Me.txtStoreSearchShow = New System.Windows.Forms.TextBox()
+        Me.StatusPanel = New System.Windows.Forms.FlowLayoutPanel()
+        Me.lblRecordCount = New System.Windows.Forms.Label()
+        Me.CountSuffixLabel = New System.Windows.Forms.Label()
+        Me.lblTotal = New System.Windows.Forms.Label()
+        Me.lblPeriod = New System.Windows.Forms.Label()
+        Me.lblSearchInfo = New System.Windows.Forms.Label()
+        Me.picStatus = New System.Windows.Forms.PictureBox()
+        Me.pnlSearch = New System.Windows.Forms.Panel()
+        Me.txtSearch = New System.Windows.Forms.TextBox()
+        Me.chkSearchProduct = New System.Windows.Forms.CheckBox()
+        Me.TxtProduct = New System.Windows.Forms.TextBox()
+        Me.txtobser = New System.Windows.Forms.TextBox()
+        Me.chkGroup = New System.Windows.Forms.CheckBox()
+        Me.PaidCheckBox = New System.Windows.Forms.CheckBox()
+        Me.dteFrom = New DevExpress.XtraEditors.DateEdit()
+        Me.dteTo = New DevExpress.XtraEditors.DateEdit()
+        Me.txtBillNumber2 = New System.Windows.Forms.TextBox()
+        Me.txtTotalAmount = New System.Windows.Forms.TextBox()
+        Me.btnSaveSXLS = New System.Windows.Forms.Button()
+        Me.LabelX1 = New DevComponents.DotNetBar.LabelX()
         Me.Mtb_Main.SuspendLayout()
         Me.GB_Main.SuspendLayout()
+        Me.StatusPanel.SuspendLayout()
         Me.GB_DateLine.SuspendLayout()
         CType(Me.GrdData, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GrdList, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -85,7 +106,6 @@ Partial Class frmCashMain
         'btnCancel
         '
         Me.btnCancel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnCancel.Image = CType(resources.GetObject("btnCancel.Image"), System.Drawing.Image)
         Me.btnCancel.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Text = "btnCancel"
@@ -94,7 +114,6 @@ Partial Class frmCashMain
         'btnSeparator2
         '
         Me.btnSeparator2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSeparator2.Image = CType(resources.GetObject("btnSeparator2.Image"), System.Drawing.Image)
         Me.btnSeparator2.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSeparator2.Name = "btnSeparator2"
         Me.btnSeparator2.Text = "btnSeparator2"
@@ -104,7 +123,6 @@ Partial Class frmCashMain
         '
         Me.btnSeparator.BeginGroup = True
         Me.btnSeparator.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSeparator.Image = CType(resources.GetObject("btnSeparator.Image"), System.Drawing.Image)
         Me.btnSeparator.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSeparator.Name = "btnSeparator"
         Me.btnSeparator.Text = "btnSeparator"
@@ -112,7 +130,6 @@ Partial Class frmCashMain
         'btnClose
         '
         Me.btnClose.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.btnClose.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Text = "btnClose"
@@ -120,7 +137,6 @@ Partial Class frmCashMain
         'btnFirst
         '
         Me.btnFirst.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnFirst.Image = CType(resources.GetObject("btnFirst.Image"), System.Drawing.Image)
         Me.btnFirst.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFirst.Name = "btnFirst"
         Me.btnFirst.Text = "btnFirst"
@@ -129,7 +145,6 @@ Partial Class frmCashMain
         '
         Me.btnPrevious.BeginGroup = True
         Me.btnPrevious.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrevious.Image = CType(resources.GetObject("btnPrevious.Image"), System.Drawing.Image)
         Me.btnPrevious.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrevious.Name = "btnPrevious"
         Me.btnPrevious.Text = "btnPrevious"
@@ -138,7 +153,6 @@ Partial Class frmCashMain
         '
         Me.btnNext.BeginGroup = True
         Me.btnNext.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnNext.Image = CType(resources.GetObject("btnNext.Image"), System.Drawing.Image)
         Me.btnNext.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNext.Name = "btnNext"
         Me.btnNext.Text = "btnNext"
@@ -150,7 +164,6 @@ Partial Class frmCashMain
         Me.btnRibbonTabGroupSortFilter.BeginGroup = True
         Me.btnRibbonTabGroupSortFilter.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnRibbonTabGroupSortFilter.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnRibbonTabGroupSortFilter.Image = CType(resources.GetObject("btnRibbonTabGroupSortFilter.Image"), System.Drawing.Image)
         Me.btnRibbonTabGroupSortFilter.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnRibbonTabGroupSortFilter.Name = "btnRibbonTabGroupSortFilter"
         Me.btnRibbonTabGroupSortFilter.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnSort, Me.btnShowGroupingSort, Me.btnShowTotalsInformationSort, Me.btnShowAdvancedSearchPanelFlyout})
@@ -159,25 +172,21 @@ Partial Class frmCashMain
         '
         'btnSort
         '
-        Me.btnSort.Image = CType(resources.GetObject("btnSort.Image"), System.Drawing.Image)
         Me.btnSort.Name = "btnSort"
         Me.btnSort.Text = "Sort By"
         '
         'btnShowGroupingSort
         '
-        Me.btnShowGroupingSort.Image = CType(resources.GetObject("btnShowGroupingSort.Image"), System.Drawing.Image)
         Me.btnShowGroupingSort.Name = "btnShowGroupingSort"
         Me.btnShowGroupingSort.Text = "Nhóm"
         '
         'btnShowTotalsInformationSort
         '
-        Me.btnShowTotalsInformationSort.Image = CType(resources.GetObject("btnShowTotalsInformationSort.Image"), System.Drawing.Image)
         Me.btnShowTotalsInformationSort.Name = "btnShowTotalsInformationSort"
         Me.btnShowTotalsInformationSort.Text = "Tổng"
         '
         'btnShowAdvancedSearchPanelFlyout
         '
-        Me.btnShowAdvancedSearchPanelFlyout.Image = CType(resources.GetObject("btnShowAdvancedSearchPanelFlyout.Image"), System.Drawing.Image)
         Me.btnShowAdvancedSearchPanelFlyout.Name = "btnShowAdvancedSearchPanelFlyout"
         Me.btnShowAdvancedSearchPanelFlyout.Text = "Tìm kiếm nâng cao"
         '
@@ -185,7 +194,6 @@ Partial Class frmCashMain
         '
         Me.btnPrint.BeginGroup = True
         Me.btnPrint.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.SubItemsExpandWidth = 14
@@ -196,7 +204,6 @@ Partial Class frmCashMain
         '
         Me.btnDocuments.BeginGroup = True
         Me.btnDocuments.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDocuments.Image = CType(resources.GetObject("btnDocuments.Image"), System.Drawing.Image)
         Me.btnDocuments.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDocuments.Name = "btnDocuments"
         Me.btnDocuments.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.Both
@@ -207,7 +214,6 @@ Partial Class frmCashMain
         'btnDocumentPrint
         '
         Me.btnDocumentPrint.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDocumentPrint.Image = CType(resources.GetObject("btnDocumentPrint.Image"), System.Drawing.Image)
         Me.btnDocumentPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDocumentPrint.Name = "btnDocumentPrint"
         Me.btnDocumentPrint.Text = "btnPrint"
@@ -215,7 +221,6 @@ Partial Class frmCashMain
         'btnPrintPreview
         '
         Me.btnPrintPreview.Enabled = False
-        Me.btnPrintPreview.Image = CType(resources.GetObject("btnPrintPreview.Image"), System.Drawing.Image)
         Me.btnPrintPreview.Name = "btnPrintPreview"
         Me.btnPrintPreview.Text = "btnPrintPreview"
         '
@@ -223,7 +228,6 @@ Partial Class frmCashMain
         '
         Me.btnOptions.BeginGroup = True
         Me.btnOptions.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnOptions.Image = CType(resources.GetObject("btnOptions.Image"), System.Drawing.Image)
         Me.btnOptions.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnOptions.Name = "btnOptions"
         Me.btnOptions.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnOption1, Me.btnOption2})
@@ -234,14 +238,12 @@ Partial Class frmCashMain
         'btnOption1
         '
         Me.btnOption1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnOption1.Image = CType(resources.GetObject("btnOption1.Image"), System.Drawing.Image)
         Me.btnOption1.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnOption1.Name = "btnOption1"
         Me.btnOption1.Text = "btnOption1"
         '
         'btnOption2
         '
-        Me.btnOption2.Image = CType(resources.GetObject("btnOption2.Image"), System.Drawing.Image)
         Me.btnOption2.Name = "btnOption2"
         Me.btnOption2.Text = "btnOption2"
         '
@@ -249,7 +251,6 @@ Partial Class frmCashMain
         '
         Me.btnLast.BeginGroup = True
         Me.btnLast.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnLast.Image = CType(resources.GetObject("btnLast.Image"), System.Drawing.Image)
         Me.btnLast.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnLast.Name = "btnLast"
         Me.btnLast.Text = "btnLast"
@@ -309,7 +310,6 @@ Partial Class frmCashMain
         Me.btnSelectDate.FlatAppearance.BorderColor = System.Drawing.Color.Silver
         Me.btnSelectDate.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSelectDate.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnSelectDate.Image = CType(resources.GetObject("btnSelectDate.Image"), System.Drawing.Image)
         Me.btnSelectDate.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnSelectDate.Location = New System.Drawing.Point(311, 53)
         Me.btnSelectDate.Name = "btnSelectDate"
@@ -406,7 +406,6 @@ Partial Class frmCashMain
         'btnSelectStore
         '
         Me.btnSelectStore.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSelectStore.Image = CType(resources.GetObject("btnSelectStore.Image"), System.Drawing.Image)
         Me.btnSelectStore.Location = New System.Drawing.Point(581, 146)
         Me.btnSelectStore.Name = "btnSelectStore"
         Me.btnSelectStore.Size = New System.Drawing.Size(36, 33)
@@ -442,20 +441,171 @@ Partial Class frmCashMain
         Me.txtStoreSearchShow.Size = New System.Drawing.Size(423, 30)
         Me.txtStoreSearchShow.TabIndex = 10038
         '
+        'StatusPanel
+        '
+        Me.StatusPanel.AutoSize = True
+        Me.StatusPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.StatusPanel.Controls.Add(Me.lblRecordCount)
+        Me.StatusPanel.Controls.Add(Me.CountSuffixLabel)
+        Me.StatusPanel.Controls.Add(Me.lblTotal)
+        Me.StatusPanel.Controls.Add(Me.lblPeriod)
+        Me.StatusPanel.Controls.Add(Me.lblSearchInfo)
+        Me.StatusPanel.Controls.Add(Me.picStatus)
+        Me.StatusPanel.Controls.Add(Me.pnlSearch)
+        Me.StatusPanel.Controls.Add(Me.txtSearch)
+        Me.StatusPanel.Controls.Add(Me.chkSearchProduct)
+        Me.StatusPanel.Controls.Add(Me.TxtProduct)
+        Me.StatusPanel.Controls.Add(Me.txtobser)
+        Me.StatusPanel.Controls.Add(Me.chkGroup)
+        Me.StatusPanel.Controls.Add(Me.PaidCheckBox)
+        Me.StatusPanel.Controls.Add(Me.dteFrom)
+        Me.StatusPanel.Controls.Add(Me.dteTo)
+        Me.StatusPanel.Controls.Add(Me.txtBillNumber2)
+        Me.StatusPanel.Controls.Add(Me.txtTotalAmount)
+        Me.StatusPanel.Controls.Add(Me.btnSaveSXLS)
+        Me.StatusPanel.Controls.Add(Me.LabelX1)
+        Me.StatusPanel.Name = "StatusPanel"
+        Me.StatusPanel.TabIndex = 30000
+        '
+        'lblRecordCount
+        '
+        Me.lblRecordCount.AutoSize = True
+        Me.lblRecordCount.Text = "lblRecordCount"
+        Me.lblRecordCount.Name = "lblRecordCount"
+        Me.lblRecordCount.TabIndex = 30001
+        '
+        'CountSuffixLabel
+        '
+        Me.CountSuffixLabel.AutoSize = True
+        Me.CountSuffixLabel.Text = "CountSuffixLabel"
+        Me.CountSuffixLabel.Name = "CountSuffixLabel"
+        Me.CountSuffixLabel.TabIndex = 30002
+        '
+        'lblTotal
+        '
+        Me.lblTotal.AutoSize = True
+        Me.lblTotal.Text = "lblTotal"
+        Me.lblTotal.Name = "lblTotal"
+        Me.lblTotal.TabIndex = 30003
+        '
+        'lblPeriod
+        '
+        Me.lblPeriod.AutoSize = True
+        Me.lblPeriod.Text = "lblPeriod"
+        Me.lblPeriod.Name = "lblPeriod"
+        Me.lblPeriod.TabIndex = 30004
+        '
+        'lblSearchInfo
+        '
+        Me.lblSearchInfo.AutoSize = True
+        Me.lblSearchInfo.Text = "lblSearchInfo"
+        Me.lblSearchInfo.Name = "lblSearchInfo"
+        Me.lblSearchInfo.TabIndex = 30005
+        '
+        'picStatus
+        '
+        Me.picStatus.Size = New System.Drawing.Size(100, 22)
+        Me.picStatus.Name = "picStatus"
+        Me.picStatus.TabIndex = 30006
+        '
+        'pnlSearch
+        '
+        Me.pnlSearch.Size = New System.Drawing.Size(100, 22)
+        Me.pnlSearch.Name = "pnlSearch"
+        Me.pnlSearch.TabIndex = 30007
+        '
+        'txtSearch
+        '
+        Me.txtSearch.Size = New System.Drawing.Size(100, 22)
+        Me.txtSearch.Name = "txtSearch"
+        Me.txtSearch.TabIndex = 30008
+        '
+        'chkSearchProduct
+        '
+        Me.chkSearchProduct.AutoSize = True
+        Me.chkSearchProduct.Text = "chkSearchProduct"
+        Me.chkSearchProduct.Name = "chkSearchProduct"
+        Me.chkSearchProduct.TabIndex = 30009
+        '
+        'TxtProduct
+        '
+        Me.TxtProduct.Size = New System.Drawing.Size(100, 22)
+        Me.TxtProduct.Name = "TxtProduct"
+        Me.TxtProduct.TabIndex = 30010
+        '
+        'txtobser
+        '
+        Me.txtobser.Size = New System.Drawing.Size(100, 22)
+        Me.txtobser.Name = "txtobser"
+        Me.txtobser.TabIndex = 30011
+        '
+        'chkGroup
+        '
+        Me.chkGroup.AutoSize = True
+        Me.chkGroup.Text = "chkGroup"
+        Me.chkGroup.Name = "chkGroup"
+        Me.chkGroup.TabIndex = 30012
+        '
+        'PaidCheckBox
+        '
+        Me.PaidCheckBox.AutoSize = True
+        Me.PaidCheckBox.Text = "PaidCheckBox"
+        Me.PaidCheckBox.Name = "PaidCheckBox"
+        Me.PaidCheckBox.TabIndex = 30013
+        '
+        'dteFrom
+        '
+        Me.dteFrom.Size = New System.Drawing.Size(130, 22)
+        Me.dteFrom.Name = "dteFrom"
+        Me.dteFrom.TabIndex = 30014
+        '
+        'dteTo
+        '
+        Me.dteTo.Size = New System.Drawing.Size(130, 22)
+        Me.dteTo.Name = "dteTo"
+        Me.dteTo.TabIndex = 30015
+        '
+        'txtBillNumber2
+        '
+        Me.txtBillNumber2.Size = New System.Drawing.Size(100, 22)
+        Me.txtBillNumber2.Name = "txtBillNumber2"
+        Me.txtBillNumber2.TabIndex = 30016
+        '
+        'txtTotalAmount
+        '
+        Me.txtTotalAmount.Size = New System.Drawing.Size(100, 22)
+        Me.txtTotalAmount.Name = "txtTotalAmount"
+        Me.txtTotalAmount.TabIndex = 30017
+        '
+        'btnSaveSXLS
+        '
+        Me.btnSaveSXLS.Size = New System.Drawing.Size(100, 22)
+        Me.btnSaveSXLS.Name = "btnSaveSXLS"
+        Me.btnSaveSXLS.TabIndex = 30018
+        '
+        'LabelX1
+        '
+        Me.LabelX1.AutoSize = True
+        Me.LabelX1.Text = "LabelX1"
+        Me.LabelX1.Name = "LabelX1"
+        Me.LabelX1.TabIndex = 30019
+        '
         'frmCashMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(1193, 750)
         Me.Controls.Add(Me.GB_Main)
+        Me.Controls.Add(Me.StatusPanel)
         Me.Controls.Add(Me.Mtb_Main)
         Me.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.Name = "frmCashMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "frmCashMain"
         Me.Mtb_Main.ResumeLayout(False)
+        Me.StatusPanel.ResumeLayout(False)
+        Me.StatusPanel.PerformLayout()
         Me.GB_Main.ResumeLayout(False)
         Me.GB_Main.PerformLayout()
         Me.GB_DateLine.ResumeLayout(False)
@@ -501,4 +651,20 @@ Partial Class frmCashMain
     Friend WithEvents lbStoreCaption As System.Windows.Forms.Label
     Friend WithEvents lbNote As System.Windows.Forms.Label
     Friend WithEvents txtStoreSearchShow As System.Windows.Forms.TextBox
+    Friend WithEvents StatusPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents txtobser As System.Windows.Forms.TextBox
+    Friend WithEvents TxtProduct As System.Windows.Forms.TextBox
+    Friend WithEvents txtBillNumber2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalAmount As System.Windows.Forms.TextBox
+    Friend WithEvents chkGroup As System.Windows.Forms.CheckBox
+    Friend WithEvents PaidCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents dteFrom As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteTo As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnSaveSXLS As System.Windows.Forms.Button
+    Friend WithEvents CountSuffixLabel As System.Windows.Forms.Label
+    Friend WithEvents lblTotal As System.Windows.Forms.Label
+    Friend WithEvents lblPeriod As System.Windows.Forms.Label
+    Friend WithEvents lblSearchInfo As System.Windows.Forms.Label
+    Friend WithEvents picStatus As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlSearch As System.Windows.Forms.Panel
 End Class

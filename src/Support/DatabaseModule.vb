@@ -29,6 +29,8 @@ Module DatabaseModule
     Public UserName As String
     Public Caption As String
     Public Items As String()
+    ''' <summary>The item ids the packed-items view has listed, cleared when it rebuilds.</summary>
+    Public ItemIDs As String
 
     Public StartTime As DateTime
     Public EndTime As DateTime

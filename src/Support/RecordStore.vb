@@ -47,6 +47,9 @@ Namespace Global.Support
             Public CompanyId As Integer
             ''' <summary>Above 0, a line added in the cash window goes to the slip totals at once.</summary>
             Public PrintLevel As Integer
+            ''' <summary>The till shift and the store whose cash sales the cash list shows.</summary>
+            Public CurrentShift As Integer
+            Public StoreID As Integer
         End Structure
 
         Public Structure ReceiptRecord
@@ -130,6 +133,8 @@ Namespace Global.Support
             ''' <summary>The cash window's last position flags and its total calculation mode (0 to 3).</summary>
             Public LastPosition As Byte
             Public CalculationMode As Integer
+            ''' <summary>Which bills the cash list's bill search shows.</summary>
+            Public PBrowseFlag As Byte
             ''' <summary>
             ''' The settings row as DatabaseModule.LoadSettings reads it, one field per column in its order.
             ''' </summary>

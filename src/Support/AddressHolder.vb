@@ -1,0 +1,14 @@
+Namespace Global.Support
+Friend NotInheritable Class AddressHolder
+    ''' <summary>
+    ''' Moves the control's left edge to the given x (Left).
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal control As Control, ByVal left As Integer)
+        control.Left = left
+    End Sub
+
+    Friend Shared Sub Attach(ByVal control As Control, ByVal left As Integer)
+        Invoke(control, left)
+    End Sub
+End Class
+End Namespace

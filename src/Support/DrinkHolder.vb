@@ -1,0 +1,18 @@
+Namespace Global.Support
+Friend NotInheritable Class DrinkHolder
+    ''' <summary>
+    ''' Sets whether the form shows a minimize box (MinimizeBox).
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal form As Form, ByVal value As Boolean)
+        form.MinimizeBox = value
+    End Sub
+
+    Friend Shared Sub Apply(ByVal form As Form, ByVal value As Boolean)
+        Invoke(form, value)
+    End Sub
+
+    Friend Shared Sub Attach(ByVal form As Form, ByVal value As Boolean)
+        Invoke(form, value)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,26 @@
+Namespace Global.Support
+Friend NotInheritable Class SharedHolder117
+    ''' <summary>
+    ''' Shows a message box with caption, buttons, icon and default button; gives back how it was closed.
+    ''' </summary>
+    Friend Shared Function Invoke(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
+        Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
+    End Function
+
+    Friend Shared Function Apply(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
+        Return Invoke(text, caption, buttons, icon, defaultButton)
+    End Function
+
+    Friend Shared Function [Call](ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
+        Return Invoke(text, caption, buttons, icon, defaultButton)
+    End Function
+
+    Friend Shared Function Execute(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
+        Return Invoke(text, caption, buttons, icon, defaultButton)
+    End Function
+
+    Friend Shared Function Run(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
+        Return Invoke(text, caption, buttons, icon, defaultButton)
+    End Function
+End Class
+End Namespace

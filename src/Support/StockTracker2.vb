@@ -1,0 +1,18 @@
+Namespace Global.Support
+Friend NotInheritable Class StockTracker2
+    ''' <summary>
+    ''' Marks the key as handled (Handled), so the control does not act on it as well.
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal e As KeyEventArgs, ByVal value As Boolean)
+        e.Handled = value
+    End Sub
+
+    Friend Shared Sub Attach(ByVal e As KeyEventArgs, ByVal value As Boolean)
+        Invoke(e, value)
+    End Sub
+
+    Friend Shared Sub Run(ByVal e As KeyEventArgs, ByVal value As Boolean)
+        Invoke(e, value)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,14 @@
+Namespace Global.Support
+Friend NotInheritable Class TerminalLock
+    ''' <summary>
+    ''' Sets how the control docks in its parent (Dock).
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal control As Control, ByVal dock As DockStyle)
+        control.Dock = dock
+    End Sub
+
+    Friend Shared Sub Apply(ByVal control As Control, ByVal dock As DockStyle)
+        Invoke(control, dock)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,14 @@
+Namespace Global.Support
+Friend NotInheritable Class YarrowHolder
+    ''' <summary>
+    ''' Sets whether the view shows its footer.
+    ''' </summary>
+    Friend Shared Sub Invoke(ByVal options As DevExpress.XtraGrid.Views.Grid.GridOptionsView, ByVal value As Boolean)
+        options.ShowFooter = value
+    End Sub
+
+    Friend Shared Sub Run(ByVal options As DevExpress.XtraGrid.Views.Grid.GridOptionsView, ByVal value As Boolean)
+        Invoke(options, value)
+    End Sub
+End Class
+End Namespace
