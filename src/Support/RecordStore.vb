@@ -37,12 +37,15 @@ Namespace Global.Support
         End Structure
 
         ''' <summary>
-        ''' The program's stored defaults, read by the windows and reports; copied on assignment like
-        ''' Product.
+        ''' The program's default settings, copied on assignment like Product.
         ''' </summary>
         Public Defaults As RecordStore.DefaultsRecord
 
         Public Structure DefaultsRecord
+            ''' <summary>
+            ''' The company whose records the windows list.
+            ''' </summary>
+            Public MasterCompanyId As Integer
             ''' <summary>The company whose cash records the cash window numbers and saves.</summary>
             Public CompanyId As Integer
             ''' <summary>Above 0, a line added in the cash window goes to the slip totals at once.</summary>
