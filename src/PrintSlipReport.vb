@@ -3,7 +3,7 @@ Imports DataDynamics.ActiveReports.Document
 Imports Support
 
 ''' <summary>
-''' Receipt slip for a cash sale. Item rows come from frmCashDetail.ItemsGrid, and the totals, date,
+''' Receipt slip for a cash sale. Item rows come from frmCashDetail.DetailGrid, and the totals, date,
 ''' time and invoice number come from the same form.
 ''' </summary>
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -439,7 +439,7 @@ Public Class PrintSlipReport
         ' with this counter. Both start at zero only on a fresh instance, and nothing here resets
         ' them.
         mintFetchCount = mintFetchCount + Support.ConstantTable.ReadInt32(163364)
-        If mintFetchCount > frmCashDetail.ItemsGrid.RowCount Then
+        If mintFetchCount > frmCashDetail.DetailGrid.RowCount Then
             eArgs.EOF = Support.ConstantTable.ReadInt32(163368) <> 0
         Else
             eArgs.EOF = Support.ConstantTable.ReadInt32(163372) <> 0
@@ -450,12 +450,12 @@ Public Class PrintSlipReport
         With frmCashDetail
             ' mintCounter is the grid row index for this detail band. CDbl below throws on an
             ' empty, DBNull or non-numeric cell, which stops the whole print.
-            txtDescription.Text = "" & Trim(CStr(.ItemsGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163376)).Value))
-            txtPrice.Text = "" & Format(CDbl(.ItemsGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163380)).Value), StringTable2.GetString(9062))
-            txtQty.Text = "" & Format(CDbl(.ItemsGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163384)).Value), StringTable2.GetString(10638))
+            txtDescription.Text = "" & Trim(CStr(.DetailGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163376)).Value))
+            txtPrice.Text = "" & Format(CDbl(.DetailGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163380)).Value), StringTable2.GetString(9062))
+            txtQty.Text = "" & Format(CDbl(.DetailGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163384)).Value), StringTable2.GetString(10638))
             ' The line total is the product of two cells, worked out here rather than read from
             ' the grid.
-            txtSumPrice.Text = Format(CDbl(.ItemsGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163388)).Value) * CDbl(.ItemsGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163392)).Value), StringTable2.GetString(9062))
+            txtSumPrice.Text = Format(CDbl(.DetailGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163388)).Value) * CDbl(.DetailGrid.Rows(mintCounter).Cells(Support.ConstantTable.ReadInt32(163392)).Value), StringTable2.GetString(9062))
         End With
         ' This adds the formatted text back, so the running sum follows whatever rounding the
         ' format applies.
@@ -517,8 +517,8 @@ Public Class PrintSlipReport
         ' page.
         lblHeaderBill1.Text = RecordStore.Product.HeaderText1
         lblHeaderBill2.Text = RecordStore.Product.HeaderText2
-        lblDateTime.Text = StringTable2.GetString(315026) & FormatDateTime(frmCashDetail.DatePicker.Value, CType(Support.ConstantTable.ReadInt32(163440), DateFormat)) & StringTable2.GetString(40113) & FormatDateTime(frmCashDetail.TimePicker.Value, CType(Support.ConstantTable.ReadInt32(163444), DateFormat))
-        lblInvoiceID.Text = StringTable2.GetString(20966) & frmCashDetail.InvoiceTextBox.Text
+        lblDateTime.Text = StringTable2.GetString(315026) & FormatDateTime(frmCashDetail.dtpEntryDate.Value, CType(Support.ConstantTable.ReadInt32(163440), DateFormat)) & StringTable2.GetString(40113) & FormatDateTime(frmCashDetail.dtpEntryTime.Value, CType(Support.ConstantTable.ReadInt32(163444), DateFormat))
+        lblInvoiceID.Text = StringTable2.GetString(20966) & frmCashDetail.txtCashNumber.Text
     End Sub
 
 End Class

@@ -106,7 +106,7 @@ Partial Public Class arCashReceiptTaxA4
                     Me.lblPhone.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153724))
                 End If
                 If RecordStore.Product.ShowPrintDate Then
-                    Me.lblPrintDate.Text = Format(frmCashDetail.dtpDate.Value, StringTable2.GetString(22572))
+                    Me.lblPrintDate.Text = Format(frmCashDetail.dtpEntryDate.Value, StringTable2.GetString(22572))
                     Me.lblPrintDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153728))
                 End If
             End With
@@ -122,7 +122,7 @@ Partial Public Class arCashReceiptTaxA4
         ' The date text is set only for payment types above the configured index. The font is
         ' applied either way.
         If frmCashDetail.cboPaymentType.SelectedIndex > ResourceReader.ReadInt32(153744) Then
-            Me.lblPaymentDate.Text = Format(frmCashDetail.dtpDate.Value, StringTable2.GetString(22572))
+            Me.lblPaymentDate.Text = Format(frmCashDetail.dtpEntryDate.Value, StringTable2.GetString(22572))
         End If
         Me.lblPaymentDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153748))
         With frmCashDetail

@@ -101,7 +101,7 @@ Partial Public Class arCashReceiptTaxA5
 			g = RecordStore.Product.ShowDate
 			If g Then
 				' The date label is left as designed unless the date option is on.
-				TextSetter.Invoke(lblDate, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.CashDetail.dtpDate), StringTable2.GetString(22572)))
+				TextSetter.Invoke(lblDate, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.CashDetail.dtpEntryDate), StringTable2.GetString(22572)))
 				Holder0452.Invoke(lblDate, SharedHolder015.Execute(StringTable2.GetString(295511), ResourceReader.ReadSingle(157224)))
 			End If
 			cashForm = CashDetailFormHolder.Form
@@ -114,7 +114,7 @@ Partial Public Class arCashReceiptTaxA5
 		g = ReceiptHolder.Invoke(ReportContext.ActiveDocument.CashDetail.cboPaymentType) > ResourceReader.ReadInt32(157228)
 		' Only the text depends on the payment-type check; the next call is applied to the label
 		' every time.
-		If g Then TextSetter.Invoke(lblChequeDate, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.CashDetail.dtpDate), StringTable2.GetString(22572)))
+		If g Then TextSetter.Invoke(lblChequeDate, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.CashDetail.dtpEntryDate), StringTable2.GetString(22572)))
 		Holder0452.Invoke(lblChequeDate, SharedHolder015.Execute(StringTable2.GetString(295511), ResourceReader.ReadSingle(157232)))
 		paymentForm = ReportContext.ActiveDocument.CashDetail
 		' Only types 2 to 4 copy the bank and cheque number. For 0 and 1, those boxes keep

@@ -12,12 +12,12 @@ Partial Public Class arPrintSlip2Inch
     Dim CountDataGridView As Integer
 
     ''' <summary>
-    ''' Runs once per row of frmCashDetail.DataGridView1 with no bound data source; the fetch after
+    ''' Runs once per row of frmCashDetail.DetailGrid with no bound data source; the fetch after
     ''' the last row sets EOF, and an empty grid ends the report on the first fetch.
     ''' </summary>
     Private Sub ActiveReport_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         temp += 1
-        If temp > frmCashDetail.DataGridView1.RowCount Then
+        If temp > frmCashDetail.DetailGrid.RowCount Then
             eArgs.EOF = True
         Else
             eArgs.EOF = False
@@ -68,8 +68,8 @@ Partial Public Class arPrintSlip2Inch
     Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Me.lblHeaderBill1.Text = RecordStore.Product.HeaderLine1
         Me.lblHeaderBill2.Text = RecordStore.Product.HeaderLine2
-        Me.lblDateTime.Text = "" & FormatDateTime(frmCashDetail.dtpDate.Value, DateFormat.ShortDate) & "" & FormatDateTime(frmCashDetail.dtpTime.Value, DateFormat.LongTime)
-        Me.lblInvoiceID.Text = "" & frmCashDetail.txtInvoiceID.Text
+        Me.lblDateTime.Text = "" & FormatDateTime(frmCashDetail.dtpEntryDate.Value, DateFormat.ShortDate) & "" & FormatDateTime(frmCashDetail.dtpEntryTime.Value, DateFormat.LongTime)
+        Me.lblInvoiceID.Text = "" & frmCashDetail.txtCashNumber.Text
 
     End Sub
 
@@ -81,20 +81,20 @@ Partial Public Class arPrintSlip2Inch
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
 
         With frmCashDetail
-            Me.txtDescription.Text = "" & Trim(.DataGridView1.Rows(CountDataGridView).Cells("Column2").Value)
+            Me.txtDescription.Text = "" & Trim(.DetailGrid.Rows(CountDataGridView).Cells("Column2").Value)
 
-            Me.txtPrice.Text = "" & FormatNumber(CDbl(.DataGridView1.Rows(CountDataGridView).Cells("Column1").Value), 2)
+            Me.txtPrice.Text = "" & FormatNumber(CDbl(.DetailGrid.Rows(CountDataGridView).Cells("Column1").Value), 2)
 
             ' Whole quantities print without decimals, others with two: 3 gives "3", 2.5 gives
             ' "2.50".
-            If .DataGridView1.Rows(CountDataGridView).Cells("Column3").Value = Int(.DataGridView1.Rows(CountDataGridView).Cells("Column3").Value) Then
-                Me.txtQty.Text = FormatNumber(Val(.DataGridView1.Rows(CountDataGridView).Cells("Column3").Value), 0)
+            If .DetailGrid.Rows(CountDataGridView).Cells("Column3").Value = Int(.DetailGrid.Rows(CountDataGridView).Cells("Column3").Value) Then
+                Me.txtQty.Text = FormatNumber(Val(.DetailGrid.Rows(CountDataGridView).Cells("Column3").Value), 0)
             Else
-                Me.txtQty.Text = FormatNumber(CDbl(.DataGridView1.Rows(CountDataGridView).Cells("Column3").Value), 2)
+                Me.txtQty.Text = FormatNumber(CDbl(.DetailGrid.Rows(CountDataGridView).Cells("Column3").Value), 2)
             End If
 
             ' Price times quantity, rounded to two places: 12.5 × 3 gives "37.50".
-            Me.txtSumPrice.Text = FormatNumber(CDbl(.DataGridView1.Rows(CountDataGridView).Cells("Column1").Value) * CDbl(.DataGridView1.Rows(CountDataGridView).Cells("Column3").Value), 2)
+            Me.txtSumPrice.Text = FormatNumber(CDbl(.DetailGrid.Rows(CountDataGridView).Cells("Column1").Value) * CDbl(.DetailGrid.Rows(CountDataGridView).Cells("Column3").Value), 2)
         End With
         StockValue += CDbl(Me.txtSumPrice.Text)
         CountDataGridView += 1

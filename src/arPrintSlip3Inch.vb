@@ -11,22 +11,22 @@ Public Class arPrintSlip3Inch
         ItemCount = ItemCount + 1
         ' ItemCount is raised before the compare, so N grid rows give N records and EOF on call N
         ' + 1. An empty grid ends the report with no detail rows.
-        If ItemCount > frmCashDetail.dtItems.RowCount Then eArgs.EOF = True Else eArgs.EOF = False
+        If ItemCount > frmCashDetail.DetailGrid.RowCount Then eArgs.EOF = True Else eArgs.EOF = False
     End Sub
 
     Private Sub Detail1_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         With frmCashDetail
             ' TempCount is the zero-based grid row and moves on once per detail, so it must stay
             ' in step with FetchData.
-            txtDescription.Text = "" & Trim(CStr(.dtItems.Rows(TempCount).Cells(1).Value))
-            txtPrice.Text = "" & Format(CDbl(.dtItems.Rows(TempCount).Cells(2).Value), "")
+            txtDescription.Text = "" & Trim(CStr(.DetailGrid.Rows(TempCount).Cells(1).Value))
+            txtPrice.Text = "" & Format(CDbl(.DetailGrid.Rows(TempCount).Cells(2).Value), "")
             ' Whole-number quantities take a separate branch from fractional ones.
-            If .dtItems.Rows(TempCount).Cells(3).Value = Int(.dtItems.Rows(TempCount).Cells(3).Value) Then
-                txtQty.Text = Format(Val(.dtItems.Rows(TempCount).Cells(3).Value), "")
+            If .DetailGrid.Rows(TempCount).Cells(3).Value = Int(.DetailGrid.Rows(TempCount).Cells(3).Value) Then
+                txtQty.Text = Format(Val(.DetailGrid.Rows(TempCount).Cells(3).Value), "")
             Else
-                txtQty.Text = Format(CDbl(.dtItems.Rows(TempCount).Cells(3).Value), "")
+                txtQty.Text = Format(CDbl(.DetailGrid.Rows(TempCount).Cells(3).Value), "")
             End If
-            txtSumPrice.Text = Format(CDbl(.dtItems.Rows(TempCount).Cells(2).Value) * CDbl(.dtItems.Rows(TempCount).Cells(3).Value), "")
+            txtSumPrice.Text = Format(CDbl(.DetailGrid.Rows(TempCount).Cells(2).Value) * CDbl(.DetailGrid.Rows(TempCount).Cells(3).Value), "")
         End With
         SumPrice += CDbl(Me.txtSumPrice.Text)
         TempCount = TempCount + 1
@@ -73,7 +73,7 @@ Public Class arPrintSlip3Inch
     Private Sub PageHeader1_Format(sender As Object, e As System.EventArgs) Handles PageHeader1.Format
         lblHeaderBill1.Text = RecordStore.Product.BillHeader1
         lblHeaderBill2.Text = RecordStore.Product.BillHeader2
-        lblDateTime.Text = "" & FormatDateTime(frmCashDetail.dtpDate.Value, DateFormat.ShortDate) & "" & FormatDateTime(frmCashDetail.dtpTime.Value, DateFormat.LongTime)
-        lblInvoiceID.Text = "" & frmCashDetail.txtInvoiceID.Text
+        lblDateTime.Text = "" & FormatDateTime(frmCashDetail.dtpEntryDate.Value, DateFormat.ShortDate) & "" & FormatDateTime(frmCashDetail.dtpEntryTime.Value, DateFormat.LongTime)
+        lblInvoiceID.Text = "" & frmCashDetail.txtCashNumber.Text
     End Sub
 End Class

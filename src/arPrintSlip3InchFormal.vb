@@ -483,7 +483,7 @@ Public Class arPrintSlip3InchFormal
     ''' </summary>
     Private Sub arPrintSlip3InchFormal_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
         fetchCount += 1
-        If fetchCount > frmCashDetail.dgvItems.RowCount Then
+        If fetchCount > frmCashDetail.DetailGrid.RowCount Then
             eArgs.EOF = True
         Else
             eArgs.EOF = False
@@ -496,17 +496,17 @@ Public Class arPrintSlip3InchFormal
     ''' </summary>
     Private Sub Detail1_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         With frmCashDetail
-            Me.txtDescription.Text = "" & Trim(.dgvItems.Rows(rowIndex).Cells(1).Value)
-            Me.txtPrice.Text = "" & Format(CDbl(.dgvItems.Rows(rowIndex).Cells(3).Value), "")
+            Me.txtDescription.Text = "" & Trim(.DetailGrid.Rows(rowIndex).Cells(1).Value)
+            Me.txtPrice.Text = "" & Format(CDbl(.DetailGrid.Rows(rowIndex).Cells(3).Value), "")
             ' A whole quantity such as 3.0 prints as 3, while a fractional one such as 2.5 keeps
             ' its decimals.
-            If .dgvItems.Rows(rowIndex).Cells(2).Value = Int(.dgvItems.Rows(rowIndex).Cells(2).Value) Then
-                Me.txtQty.Text = Format(CInt(.dgvItems.Rows(rowIndex).Cells(2).Value), "")
+            If .DetailGrid.Rows(rowIndex).Cells(2).Value = Int(.DetailGrid.Rows(rowIndex).Cells(2).Value) Then
+                Me.txtQty.Text = Format(CInt(.DetailGrid.Rows(rowIndex).Cells(2).Value), "")
             Else
-                Me.txtQty.Text = Format(CDbl(.dgvItems.Rows(rowIndex).Cells(2).Value), "")
+                Me.txtQty.Text = Format(CDbl(.DetailGrid.Rows(rowIndex).Cells(2).Value), "")
             End If
             ' Line total is quantity times unit price, e.g. 2.5 x 4 = 10.
-            Me.txtSumPrice.Text = Format(CDbl(.dgvItems.Rows(rowIndex).Cells(2).Value) * CDbl(.dgvItems.Rows(rowIndex).Cells(3).Value), "")
+            Me.txtSumPrice.Text = Format(CDbl(.DetailGrid.Rows(rowIndex).Cells(2).Value) * CDbl(.DetailGrid.Rows(rowIndex).Cells(3).Value), "")
         End With
         ' The running total is parsed back from the printed line total, so that text must stay
         ' numeric or CDbl raises an error.
@@ -575,7 +575,7 @@ Public Class arPrintSlip3InchFormal
         Me.lblHeaderBill4.Text = RecordStore.Product.Website
         ' Date and time come from two separate pickers, the date in short form and the time in
         ' long form.
-        Me.lblDateTime.Text = "" & FormatDateTime(frmCashDetail.dtpDate.Value, DateFormat.ShortDate) & "" & FormatDateTime(frmCashDetail.dtpTime.Value, DateFormat.LongTime)
-        Me.lblInvoiceID.Text = "" & frmCashDetail.txtInvoiceNo.Text
+        Me.lblDateTime.Text = "" & FormatDateTime(frmCashDetail.dtpEntryDate.Value, DateFormat.ShortDate) & "" & FormatDateTime(frmCashDetail.dtpEntryTime.Value, DateFormat.LongTime)
+        Me.lblInvoiceID.Text = "" & frmCashDetail.txtCashNumber.Text
     End Sub
 End Class

@@ -25,6 +25,9 @@ Partial Class frmCashDetail
     Friend WithEvents ChangeLabel As System.Windows.Forms.Label
     Friend WithEvents ChangeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents NoteTextBox As System.Windows.Forms.TextBox
+
+
+
     Friend WithEvents cboCashType As System.Windows.Forms.ComboBox
     Friend WithEvents cboCashYear As System.Windows.Forms.ComboBox
     Friend WithEvents cboCashier As System.Windows.Forms.ComboBox
@@ -32,6 +35,8 @@ Partial Class frmCashDetail
     Friend WithEvents cboPeriod As System.Windows.Forms.ComboBox
     Friend WithEvents cboShift As System.Windows.Forms.ComboBox
     Friend WithEvents cmbName As System.Windows.Forms.ComboBox
+    Friend WithEvents cboPaymentType As System.Windows.Forms.ComboBox
+    Friend WithEvents cboBank As System.Windows.Forms.ComboBox
     Friend WithEvents chkAmountDiscount As System.Windows.Forms.CheckBox
     Friend WithEvents chkByBalance As System.Windows.Forms.CheckBox
     Friend WithEvents chkCashClosed As System.Windows.Forms.CheckBox
@@ -41,11 +46,16 @@ Partial Class frmCashDetail
     Friend WithEvents chkMode As System.Windows.Forms.CheckBox
     Friend WithEvents chkOption As System.Windows.Forms.CheckBox
     Friend WithEvents chkStatus As System.Windows.Forms.CheckBox
+    Friend WithEvents chkConcept As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRemarks As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowComment As System.Windows.Forms.CheckBox
     Friend WithEvents dtpCashDate As System.Windows.Forms.DateTimePicker
     Friend WithEvents dtpEntryDate As System.Windows.Forms.DateTimePicker
     Friend WithEvents dtpEntryTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtTransNumber As System.Windows.Forms.DateTimePicker
     Friend WithEvents lblTotal As System.Windows.Forms.Label
     Friend WithEvents lblTotalAmount As System.Windows.Forms.Label
+    Friend WithEvents lblCopies As System.Windows.Forms.Label
     Friend WithEvents optBankTransaction As System.Windows.Forms.RadioButton
     Friend WithEvents rbtCustomer As System.Windows.Forms.RadioButton
     Friend WithEvents rbtSupplier As System.Windows.Forms.RadioButton
@@ -86,6 +96,26 @@ Partial Class frmCashDetail
     Friend WithEvents txtTotalAmount_Credit As System.Windows.Forms.TextBox
     Friend WithEvents txtTotalAmount_Grand As System.Windows.Forms.TextBox
     Friend WithEvents txtTotalDeduction As System.Windows.Forms.TextBox
+    Friend WithEvents txtSubtotal As System.Windows.Forms.TextBox
+    Friend WithEvents txtReference As System.Windows.Forms.TextBox
+    Friend WithEvents txtConcept As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalPaid As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotal As System.Windows.Forms.TextBox
+    Friend WithEvents txtTaxAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtPaidBy As System.Windows.Forms.TextBox
+    Friend WithEvents txtOtherTax As System.Windows.Forms.TextBox
+    Friend WithEvents txtMunicipalAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtIVARetention As System.Windows.Forms.TextBox
+    Friend WithEvents txtIRRate As System.Windows.Forms.TextBox
+    Friend WithEvents txtIRAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtCustomer As System.Windows.Forms.TextBox
+    Friend WithEvents txtCurrency As System.Windows.Forms.TextBox
+    Friend WithEvents txtCustomerName As System.Windows.Forms.TextBox
+    Friend WithEvents txtFee As System.Windows.Forms.TextBox
+    Friend WithEvents txtComment As System.Windows.Forms.TextBox
+    Friend WithEvents txtCitizenName As System.Windows.Forms.TextBox
+    Friend WithEvents txtChequeNumber As System.Windows.Forms.TextBox
+    Friend WithEvents txtCopies As System.Windows.Forms.TextBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
 
@@ -129,6 +159,26 @@ Partial Class frmCashDetail
         Me.txtTotalAmount_Credit = New System.Windows.Forms.TextBox()
         Me.txtTotalAmount_Grand = New System.Windows.Forms.TextBox()
         Me.txtTotalDeduction = New System.Windows.Forms.TextBox()
+        Me.txtSubtotal = New System.Windows.Forms.TextBox()
+        Me.txtReference = New System.Windows.Forms.TextBox()
+        Me.txtConcept = New System.Windows.Forms.TextBox()
+        Me.txtTotalPaid = New System.Windows.Forms.TextBox()
+        Me.txtTotal = New System.Windows.Forms.TextBox()
+        Me.txtTaxAmount = New System.Windows.Forms.TextBox()
+        Me.txtPaidBy = New System.Windows.Forms.TextBox()
+        Me.txtOtherTax = New System.Windows.Forms.TextBox()
+        Me.txtMunicipalAmount = New System.Windows.Forms.TextBox()
+        Me.txtIVARetention = New System.Windows.Forms.TextBox()
+        Me.txtIRRate = New System.Windows.Forms.TextBox()
+        Me.txtIRAmount = New System.Windows.Forms.TextBox()
+        Me.txtCustomer = New System.Windows.Forms.TextBox()
+        Me.txtCurrency = New System.Windows.Forms.TextBox()
+        Me.txtCustomerName = New System.Windows.Forms.TextBox()
+        Me.txtFee = New System.Windows.Forms.TextBox()
+        Me.txtComment = New System.Windows.Forms.TextBox()
+        Me.txtCitizenName = New System.Windows.Forms.TextBox()
+        Me.txtChequeNumber = New System.Windows.Forms.TextBox()
+        Me.txtCopies = New System.Windows.Forms.TextBox()
         Me.txtItemCount = New System.Windows.Forms.TextBox()
         Me.txtGrossAmount = New System.Windows.Forms.TextBox()
         Me.txtDiscountAmount = New System.Windows.Forms.TextBox()
@@ -141,6 +191,7 @@ Partial Class frmCashDetail
         Me.dtpCashDate = New System.Windows.Forms.DateTimePicker()
         Me.dtpEntryDate = New System.Windows.Forms.DateTimePicker()
         Me.dtpEntryTime = New System.Windows.Forms.DateTimePicker()
+        Me.txtTransNumber = New System.Windows.Forms.DateTimePicker()
         Me.cboCashType = New System.Windows.Forms.ComboBox()
         Me.cboCashYear = New System.Windows.Forms.ComboBox()
         Me.cboCashier = New System.Windows.Forms.ComboBox()
@@ -148,6 +199,8 @@ Partial Class frmCashDetail
         Me.cboPeriod = New System.Windows.Forms.ComboBox()
         Me.cboShift = New System.Windows.Forms.ComboBox()
         Me.cmbName = New System.Windows.Forms.ComboBox()
+        Me.cboPaymentType = New System.Windows.Forms.ComboBox()
+        Me.cboBank = New System.Windows.Forms.ComboBox()
         Me.cmbVatType = New System.Windows.Forms.ComboBox()
         Me.chkAmountDiscount = New System.Windows.Forms.CheckBox()
         Me.chkByBalance = New System.Windows.Forms.CheckBox()
@@ -158,6 +211,9 @@ Partial Class frmCashDetail
         Me.chkMode = New System.Windows.Forms.CheckBox()
         Me.chkOption = New System.Windows.Forms.CheckBox()
         Me.chkStatus = New System.Windows.Forms.CheckBox()
+        Me.chkConcept = New System.Windows.Forms.CheckBox()
+        Me.chkRemarks = New System.Windows.Forms.CheckBox()
+        Me.chkShowComment = New System.Windows.Forms.CheckBox()
         Me.chkItemDiscount = New System.Windows.Forms.CheckBox()
         Me.optBankTransaction = New System.Windows.Forms.RadioButton()
         Me.rbtCustomer = New System.Windows.Forms.RadioButton()
@@ -166,6 +222,7 @@ Partial Class frmCashDetail
         Me.rdoOption2 = New System.Windows.Forms.RadioButton()
         Me.lblTotal = New System.Windows.Forms.Label()
         Me.lblTotalAmount = New System.Windows.Forms.Label()
+        Me.lblCopies = New System.Windows.Forms.Label()
         Me.lblNetAmount = New System.Windows.Forms.Label()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
@@ -221,6 +278,26 @@ Partial Class frmCashDetail
         Me.LayoutPanel.Controls.Add(Me.txtTotalAmount_Credit)
         Me.LayoutPanel.Controls.Add(Me.txtTotalAmount_Grand)
         Me.LayoutPanel.Controls.Add(Me.txtTotalDeduction)
+        Me.LayoutPanel.Controls.Add(Me.txtSubtotal)
+        Me.LayoutPanel.Controls.Add(Me.txtReference)
+        Me.LayoutPanel.Controls.Add(Me.txtConcept)
+        Me.LayoutPanel.Controls.Add(Me.txtTotalPaid)
+        Me.LayoutPanel.Controls.Add(Me.txtTotal)
+        Me.LayoutPanel.Controls.Add(Me.txtTaxAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtPaidBy)
+        Me.LayoutPanel.Controls.Add(Me.txtOtherTax)
+        Me.LayoutPanel.Controls.Add(Me.txtMunicipalAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtIVARetention)
+        Me.LayoutPanel.Controls.Add(Me.txtIRRate)
+        Me.LayoutPanel.Controls.Add(Me.txtIRAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtCustomer)
+        Me.LayoutPanel.Controls.Add(Me.txtCurrency)
+        Me.LayoutPanel.Controls.Add(Me.txtCustomerName)
+        Me.LayoutPanel.Controls.Add(Me.txtFee)
+        Me.LayoutPanel.Controls.Add(Me.txtComment)
+        Me.LayoutPanel.Controls.Add(Me.txtCitizenName)
+        Me.LayoutPanel.Controls.Add(Me.txtChequeNumber)
+        Me.LayoutPanel.Controls.Add(Me.txtCopies)
         Me.LayoutPanel.Controls.Add(Me.txtItemCount)
         Me.LayoutPanel.Controls.Add(Me.txtGrossAmount)
         Me.LayoutPanel.Controls.Add(Me.txtDiscountAmount)
@@ -233,6 +310,7 @@ Partial Class frmCashDetail
         Me.LayoutPanel.Controls.Add(Me.dtpCashDate)
         Me.LayoutPanel.Controls.Add(Me.dtpEntryDate)
         Me.LayoutPanel.Controls.Add(Me.dtpEntryTime)
+        Me.LayoutPanel.Controls.Add(Me.txtTransNumber)
         Me.LayoutPanel.Controls.Add(Me.cboCashType)
         Me.LayoutPanel.Controls.Add(Me.cboCashYear)
         Me.LayoutPanel.Controls.Add(Me.cboCashier)
@@ -240,6 +318,8 @@ Partial Class frmCashDetail
         Me.LayoutPanel.Controls.Add(Me.cboPeriod)
         Me.LayoutPanel.Controls.Add(Me.cboShift)
         Me.LayoutPanel.Controls.Add(Me.cmbName)
+        Me.LayoutPanel.Controls.Add(Me.cboPaymentType)
+        Me.LayoutPanel.Controls.Add(Me.cboBank)
         Me.LayoutPanel.Controls.Add(Me.cmbVatType)
         Me.LayoutPanel.Controls.Add(Me.chkAmountDiscount)
         Me.LayoutPanel.Controls.Add(Me.chkByBalance)
@@ -250,6 +330,9 @@ Partial Class frmCashDetail
         Me.LayoutPanel.Controls.Add(Me.chkMode)
         Me.LayoutPanel.Controls.Add(Me.chkOption)
         Me.LayoutPanel.Controls.Add(Me.chkStatus)
+        Me.LayoutPanel.Controls.Add(Me.chkConcept)
+        Me.LayoutPanel.Controls.Add(Me.chkRemarks)
+        Me.LayoutPanel.Controls.Add(Me.chkShowComment)
         Me.LayoutPanel.Controls.Add(Me.chkItemDiscount)
         Me.LayoutPanel.Controls.Add(Me.optBankTransaction)
         Me.LayoutPanel.Controls.Add(Me.rbtCustomer)
@@ -258,6 +341,7 @@ Partial Class frmCashDetail
         Me.LayoutPanel.Controls.Add(Me.rdoOption2)
         Me.LayoutPanel.Controls.Add(Me.lblTotal)
         Me.LayoutPanel.Controls.Add(Me.lblTotalAmount)
+        Me.LayoutPanel.Controls.Add(Me.lblCopies)
         Me.LayoutPanel.Controls.Add(Me.lblNetAmount)
         Me.LayoutPanel.Controls.Add(Me.Panel1)
         Me.LayoutPanel.Controls.Add(Me.Panel2)
@@ -472,263 +556,429 @@ Partial Class frmCashDetail
         Me.txtTotalDeduction.Name = "txtTotalDeduction"
         Me.txtTotalDeduction.TabIndex = 34
         '
+        'txtSubtotal
+        '
+        Me.txtSubtotal.Size = New System.Drawing.Size(110, 20)
+        Me.txtSubtotal.Name = "txtSubtotal"
+        Me.txtSubtotal.TabIndex = 35
+        '
+        'txtReference
+        '
+        Me.txtReference.Size = New System.Drawing.Size(110, 20)
+        Me.txtReference.Name = "txtReference"
+        Me.txtReference.TabIndex = 36
+        '
+        'txtConcept
+        '
+        Me.txtConcept.Size = New System.Drawing.Size(110, 20)
+        Me.txtConcept.Name = "txtConcept"
+        Me.txtConcept.TabIndex = 37
+        '
+        'txtTotalPaid
+        '
+        Me.txtTotalPaid.Size = New System.Drawing.Size(110, 20)
+        Me.txtTotalPaid.Name = "txtTotalPaid"
+        Me.txtTotalPaid.TabIndex = 38
+        '
+        'txtTotal
+        '
+        Me.txtTotal.Size = New System.Drawing.Size(110, 20)
+        Me.txtTotal.Name = "txtTotal"
+        Me.txtTotal.TabIndex = 39
+        '
+        'txtTaxAmount
+        '
+        Me.txtTaxAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtTaxAmount.Name = "txtTaxAmount"
+        Me.txtTaxAmount.TabIndex = 40
+        '
+        'txtPaidBy
+        '
+        Me.txtPaidBy.Size = New System.Drawing.Size(110, 20)
+        Me.txtPaidBy.Name = "txtPaidBy"
+        Me.txtPaidBy.TabIndex = 41
+        '
+        'txtOtherTax
+        '
+        Me.txtOtherTax.Size = New System.Drawing.Size(110, 20)
+        Me.txtOtherTax.Name = "txtOtherTax"
+        Me.txtOtherTax.TabIndex = 42
+        '
+        'txtMunicipalAmount
+        '
+        Me.txtMunicipalAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtMunicipalAmount.Name = "txtMunicipalAmount"
+        Me.txtMunicipalAmount.TabIndex = 43
+        '
+        'txtIVARetention
+        '
+        Me.txtIVARetention.Size = New System.Drawing.Size(110, 20)
+        Me.txtIVARetention.Name = "txtIVARetention"
+        Me.txtIVARetention.TabIndex = 44
+        '
+        'txtIRRate
+        '
+        Me.txtIRRate.Size = New System.Drawing.Size(110, 20)
+        Me.txtIRRate.Name = "txtIRRate"
+        Me.txtIRRate.TabIndex = 45
+        '
+        'txtIRAmount
+        '
+        Me.txtIRAmount.Size = New System.Drawing.Size(110, 20)
+        Me.txtIRAmount.Name = "txtIRAmount"
+        Me.txtIRAmount.TabIndex = 46
+        '
+        'txtCustomer
+        '
+        Me.txtCustomer.Size = New System.Drawing.Size(110, 20)
+        Me.txtCustomer.Name = "txtCustomer"
+        Me.txtCustomer.TabIndex = 47
+        '
+        'txtCurrency
+        '
+        Me.txtCurrency.Size = New System.Drawing.Size(110, 20)
+        Me.txtCurrency.Name = "txtCurrency"
+        Me.txtCurrency.TabIndex = 48
+        '
+        'txtCustomerName
+        '
+        Me.txtCustomerName.Size = New System.Drawing.Size(110, 20)
+        Me.txtCustomerName.Name = "txtCustomerName"
+        Me.txtCustomerName.TabIndex = 49
+        '
+        'txtFee
+        '
+        Me.txtFee.Size = New System.Drawing.Size(110, 20)
+        Me.txtFee.Name = "txtFee"
+        Me.txtFee.TabIndex = 50
+        '
+        'txtComment
+        '
+        Me.txtComment.Size = New System.Drawing.Size(110, 20)
+        Me.txtComment.Name = "txtComment"
+        Me.txtComment.TabIndex = 51
+        '
+        'txtCitizenName
+        '
+        Me.txtCitizenName.Size = New System.Drawing.Size(110, 20)
+        Me.txtCitizenName.Name = "txtCitizenName"
+        Me.txtCitizenName.TabIndex = 52
+        '
+        'txtChequeNumber
+        '
+        Me.txtChequeNumber.Size = New System.Drawing.Size(110, 20)
+        Me.txtChequeNumber.Name = "txtChequeNumber"
+        Me.txtChequeNumber.TabIndex = 53
+        '
+        'txtCopies
+        '
+        Me.txtCopies.Size = New System.Drawing.Size(110, 20)
+        Me.txtCopies.Name = "txtCopies"
+        Me.txtCopies.TabIndex = 54
+        '
         'txtItemCount
         '
         Me.txtItemCount.Size = New System.Drawing.Size(110, 20)
         Me.txtItemCount.Name = "txtItemCount"
-        Me.txtItemCount.TabIndex = 35
+        Me.txtItemCount.TabIndex = 55
         '
         'txtGrossAmount
         '
         Me.txtGrossAmount.Size = New System.Drawing.Size(110, 20)
         Me.txtGrossAmount.Name = "txtGrossAmount"
-        Me.txtGrossAmount.TabIndex = 36
+        Me.txtGrossAmount.TabIndex = 56
         '
         'txtDiscountAmount
         '
         Me.txtDiscountAmount.Size = New System.Drawing.Size(110, 20)
         Me.txtDiscountAmount.Name = "txtDiscountAmount"
-        Me.txtDiscountAmount.TabIndex = 37
+        Me.txtDiscountAmount.TabIndex = 57
         '
         'txtCashDiscountPercent
         '
         Me.txtCashDiscountPercent.Size = New System.Drawing.Size(110, 20)
         Me.txtCashDiscountPercent.Name = "txtCashDiscountPercent"
-        Me.txtCashDiscountPercent.TabIndex = 38
+        Me.txtCashDiscountPercent.TabIndex = 58
         '
         'txtCashDiscountAmount
         '
         Me.txtCashDiscountAmount.Size = New System.Drawing.Size(110, 20)
         Me.txtCashDiscountAmount.Name = "txtCashDiscountAmount"
-        Me.txtCashDiscountAmount.TabIndex = 39
+        Me.txtCashDiscountAmount.TabIndex = 59
         '
         'txtVatAmount
         '
         Me.txtVatAmount.Size = New System.Drawing.Size(110, 20)
         Me.txtVatAmount.Name = "txtVatAmount"
-        Me.txtVatAmount.TabIndex = 40
+        Me.txtVatAmount.TabIndex = 60
         '
         'txtNetAmount
         '
         Me.txtNetAmount.Size = New System.Drawing.Size(110, 20)
         Me.txtNetAmount.Name = "txtNetAmount"
-        Me.txtNetAmount.TabIndex = 41
+        Me.txtNetAmount.TabIndex = 61
         '
         'txtVatPercent
         '
         Me.txtVatPercent.Size = New System.Drawing.Size(110, 20)
         Me.txtVatPercent.Name = "txtVatPercent"
-        Me.txtVatPercent.TabIndex = 42
+        Me.txtVatPercent.TabIndex = 62
         '
         'ChangeTextBox
         '
         Me.ChangeTextBox.Size = New System.Drawing.Size(110, 20)
         Me.ChangeTextBox.Name = "ChangeTextBox"
-        Me.ChangeTextBox.TabIndex = 43
+        Me.ChangeTextBox.TabIndex = 63
         '
         'dtpCashDate
         '
         Me.dtpCashDate.Size = New System.Drawing.Size(110, 20)
         Me.dtpCashDate.Name = "dtpCashDate"
-        Me.dtpCashDate.TabIndex = 44
+        Me.dtpCashDate.TabIndex = 64
         '
         'dtpEntryDate
         '
         Me.dtpEntryDate.Size = New System.Drawing.Size(110, 20)
         Me.dtpEntryDate.Name = "dtpEntryDate"
-        Me.dtpEntryDate.TabIndex = 45
+        Me.dtpEntryDate.TabIndex = 65
         '
         'dtpEntryTime
         '
         Me.dtpEntryTime.Size = New System.Drawing.Size(110, 20)
         Me.dtpEntryTime.Name = "dtpEntryTime"
-        Me.dtpEntryTime.TabIndex = 46
+        Me.dtpEntryTime.TabIndex = 66
+        '
+        'txtTransNumber
+        '
+        Me.txtTransNumber.Size = New System.Drawing.Size(110, 20)
+        Me.txtTransNumber.Name = "txtTransNumber"
+        Me.txtTransNumber.TabIndex = 67
         '
         'cboCashType
         '
         Me.cboCashType.Size = New System.Drawing.Size(110, 20)
         Me.cboCashType.Name = "cboCashType"
-        Me.cboCashType.TabIndex = 47
+        Me.cboCashType.TabIndex = 68
         '
         'cboCashYear
         '
         Me.cboCashYear.Size = New System.Drawing.Size(110, 20)
         Me.cboCashYear.Name = "cboCashYear"
-        Me.cboCashYear.TabIndex = 48
+        Me.cboCashYear.TabIndex = 69
         '
         'cboCashier
         '
         Me.cboCashier.Size = New System.Drawing.Size(110, 20)
         Me.cboCashier.Name = "cboCashier"
-        Me.cboCashier.TabIndex = 49
+        Me.cboCashier.TabIndex = 70
         '
         'cboCurrency
         '
         Me.cboCurrency.Size = New System.Drawing.Size(110, 20)
         Me.cboCurrency.Name = "cboCurrency"
-        Me.cboCurrency.TabIndex = 50
+        Me.cboCurrency.TabIndex = 71
         '
         'cboPeriod
         '
         Me.cboPeriod.Size = New System.Drawing.Size(110, 20)
         Me.cboPeriod.Name = "cboPeriod"
-        Me.cboPeriod.TabIndex = 51
+        Me.cboPeriod.TabIndex = 72
         '
         'cboShift
         '
         Me.cboShift.Size = New System.Drawing.Size(110, 20)
         Me.cboShift.Name = "cboShift"
-        Me.cboShift.TabIndex = 52
+        Me.cboShift.TabIndex = 73
         '
         'cmbName
         '
         Me.cmbName.Size = New System.Drawing.Size(110, 20)
         Me.cmbName.Name = "cmbName"
-        Me.cmbName.TabIndex = 53
+        Me.cmbName.TabIndex = 74
+        '
+        'cboPaymentType
+        '
+        Me.cboPaymentType.Size = New System.Drawing.Size(110, 20)
+        Me.cboPaymentType.Name = "cboPaymentType"
+        Me.cboPaymentType.TabIndex = 75
+        '
+        'cboBank
+        '
+        Me.cboBank.Size = New System.Drawing.Size(110, 20)
+        Me.cboBank.Name = "cboBank"
+        Me.cboBank.TabIndex = 76
         '
         'cmbVatType
         '
         Me.cmbVatType.Size = New System.Drawing.Size(110, 20)
         Me.cmbVatType.Name = "cmbVatType"
-        Me.cmbVatType.TabIndex = 54
+        Me.cmbVatType.TabIndex = 77
         '
         'chkAmountDiscount
         '
         Me.chkAmountDiscount.AutoSize = True
         Me.chkAmountDiscount.Text = "chkAmountDiscount"
         Me.chkAmountDiscount.Name = "chkAmountDiscount"
-        Me.chkAmountDiscount.TabIndex = 55
+        Me.chkAmountDiscount.TabIndex = 78
         '
         'chkByBalance
         '
         Me.chkByBalance.AutoSize = True
         Me.chkByBalance.Text = "chkByBalance"
         Me.chkByBalance.Name = "chkByBalance"
-        Me.chkByBalance.TabIndex = 56
+        Me.chkByBalance.TabIndex = 79
         '
         'chkCashClosed
         '
         Me.chkCashClosed.AutoSize = True
         Me.chkCashClosed.Text = "chkCashClosed"
         Me.chkCashClosed.Name = "chkCashClosed"
-        Me.chkCashClosed.TabIndex = 57
+        Me.chkCashClosed.TabIndex = 80
         '
         'chkCashPrinted
         '
         Me.chkCashPrinted.AutoSize = True
         Me.chkCashPrinted.Text = "chkCashPrinted"
         Me.chkCashPrinted.Name = "chkCashPrinted"
-        Me.chkCashPrinted.TabIndex = 58
+        Me.chkCashPrinted.TabIndex = 81
         '
         'chkDetail
         '
         Me.chkDetail.AutoSize = True
         Me.chkDetail.Text = "chkDetail"
         Me.chkDetail.Name = "chkDetail"
-        Me.chkDetail.TabIndex = 59
+        Me.chkDetail.TabIndex = 82
         '
         'chkDiscAmount
         '
         Me.chkDiscAmount.AutoSize = True
         Me.chkDiscAmount.Text = "chkDiscAmount"
         Me.chkDiscAmount.Name = "chkDiscAmount"
-        Me.chkDiscAmount.TabIndex = 60
+        Me.chkDiscAmount.TabIndex = 83
         '
         'chkMode
         '
         Me.chkMode.AutoSize = True
         Me.chkMode.Text = "chkMode"
         Me.chkMode.Name = "chkMode"
-        Me.chkMode.TabIndex = 61
+        Me.chkMode.TabIndex = 84
         '
         'chkOption
         '
         Me.chkOption.AutoSize = True
         Me.chkOption.Text = "chkOption"
         Me.chkOption.Name = "chkOption"
-        Me.chkOption.TabIndex = 62
+        Me.chkOption.TabIndex = 85
         '
         'chkStatus
         '
         Me.chkStatus.AutoSize = True
         Me.chkStatus.Text = "chkStatus"
         Me.chkStatus.Name = "chkStatus"
-        Me.chkStatus.TabIndex = 63
+        Me.chkStatus.TabIndex = 86
+        '
+        'chkConcept
+        '
+        Me.chkConcept.AutoSize = True
+        Me.chkConcept.Text = "chkConcept"
+        Me.chkConcept.Name = "chkConcept"
+        Me.chkConcept.TabIndex = 87
+        '
+        'chkRemarks
+        '
+        Me.chkRemarks.AutoSize = True
+        Me.chkRemarks.Text = "chkRemarks"
+        Me.chkRemarks.Name = "chkRemarks"
+        Me.chkRemarks.TabIndex = 88
+        '
+        'chkShowComment
+        '
+        Me.chkShowComment.AutoSize = True
+        Me.chkShowComment.Text = "chkShowComment"
+        Me.chkShowComment.Name = "chkShowComment"
+        Me.chkShowComment.TabIndex = 89
         '
         'chkItemDiscount
         '
         Me.chkItemDiscount.AutoSize = True
         Me.chkItemDiscount.Text = "chkItemDiscount"
         Me.chkItemDiscount.Name = "chkItemDiscount"
-        Me.chkItemDiscount.TabIndex = 64
+        Me.chkItemDiscount.TabIndex = 90
         '
         'optBankTransaction
         '
         Me.optBankTransaction.AutoSize = True
         Me.optBankTransaction.Text = "optBankTransaction"
         Me.optBankTransaction.Name = "optBankTransaction"
-        Me.optBankTransaction.TabIndex = 65
+        Me.optBankTransaction.TabIndex = 91
         '
         'rbtCustomer
         '
         Me.rbtCustomer.AutoSize = True
         Me.rbtCustomer.Text = "rbtCustomer"
         Me.rbtCustomer.Name = "rbtCustomer"
-        Me.rbtCustomer.TabIndex = 66
+        Me.rbtCustomer.TabIndex = 92
         '
         'rbtSupplier
         '
         Me.rbtSupplier.AutoSize = True
         Me.rbtSupplier.Text = "rbtSupplier"
         Me.rbtSupplier.Name = "rbtSupplier"
-        Me.rbtSupplier.TabIndex = 67
+        Me.rbtSupplier.TabIndex = 93
         '
         'rdoOption1
         '
         Me.rdoOption1.AutoSize = True
         Me.rdoOption1.Text = "rdoOption1"
         Me.rdoOption1.Name = "rdoOption1"
-        Me.rdoOption1.TabIndex = 68
+        Me.rdoOption1.TabIndex = 94
         '
         'rdoOption2
         '
         Me.rdoOption2.AutoSize = True
         Me.rdoOption2.Text = "rdoOption2"
         Me.rdoOption2.Name = "rdoOption2"
-        Me.rdoOption2.TabIndex = 69
+        Me.rdoOption2.TabIndex = 95
         '
         'lblTotal
         '
         Me.lblTotal.AutoSize = True
         Me.lblTotal.Text = "lblTotal"
         Me.lblTotal.Name = "lblTotal"
-        Me.lblTotal.TabIndex = 70
+        Me.lblTotal.TabIndex = 96
         '
         'lblTotalAmount
         '
         Me.lblTotalAmount.AutoSize = True
         Me.lblTotalAmount.Text = "lblTotalAmount"
         Me.lblTotalAmount.Name = "lblTotalAmount"
-        Me.lblTotalAmount.TabIndex = 71
+        Me.lblTotalAmount.TabIndex = 97
+        '
+        'lblCopies
+        '
+        Me.lblCopies.AutoSize = True
+        Me.lblCopies.Text = "lblCopies"
+        Me.lblCopies.Name = "lblCopies"
+        Me.lblCopies.TabIndex = 98
         '
         'lblNetAmount
         '
         Me.lblNetAmount.AutoSize = True
         Me.lblNetAmount.Text = "lblNetAmount"
         Me.lblNetAmount.Name = "lblNetAmount"
-        Me.lblNetAmount.TabIndex = 72
+        Me.lblNetAmount.TabIndex = 99
         '
         'Panel1
         '
         Me.Panel1.Size = New System.Drawing.Size(110, 20)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.TabIndex = 73
+        Me.Panel1.TabIndex = 100
         '
         'Panel2
         '
         Me.Panel2.Size = New System.Drawing.Size(110, 20)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.TabIndex = 74
+        Me.Panel2.TabIndex = 101
         '
         'frmCashDetail
         '

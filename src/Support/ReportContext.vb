@@ -15,6 +15,16 @@ Friend NotInheritable Class ReportContext
         ''' </summary>
         Friend Property Instance As Form
         Friend Property Current As Object
+
+        ''' <summary>
+        ''' The receipt settings, the receipt rows and the receipt and settings windows that the cash
+        ''' receipts read. None of them is part of this source: each is Nothing until the program
+        ''' sets one.
+        ''' </summary>
+        Friend Property Settings As Object
+        Friend Property ReceiptData As Object
+        Friend Property frmConfiguracion As Object
+        Friend Property frmRecibo As Object
     End Class
 End Class
 End Namespace

@@ -8,7 +8,7 @@ Imports Support
 Public Class PrintSlipTests
     Private Shared Function SlipPages(ByVal rows As Integer) As Integer
         Dim cash As frmCashDetail = BelriRia.My.MyProject.Forms.frmCashDetail
-        Dim grid As DataGridView = cash.DataGridView1
+        Dim grid As DataGridView = cash.DetailGrid
         grid.AllowUserToAddRows = False
         grid.Columns.Clear()
         grid.Columns.Add("Column1", "Price")
