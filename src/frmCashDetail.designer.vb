@@ -26,8 +26,6 @@ Partial Class frmCashDetail
     Friend WithEvents ChangeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents NoteTextBox As System.Windows.Forms.TextBox
 
-
-
     Friend WithEvents cboCashType As System.Windows.Forms.ComboBox
     Friend WithEvents cboCashYear As System.Windows.Forms.ComboBox
     Friend WithEvents cboCashier As System.Windows.Forms.ComboBox
@@ -239,7 +237,7 @@ Partial Class frmCashDetail
         'LayoutPanel
         '
         Me.LayoutPanel.AutoSize = True
-        Me.LayoutPanel.ColumnCount = 8
+        Me.LayoutPanel.ColumnCount = 7
         Me.LayoutPanel.Dock = System.Windows.Forms.DockStyle.Top
         Me.LayoutPanel.Name = "LayoutPanel"
         Me.LayoutPanel.TabIndex = 0
@@ -982,7 +980,7 @@ Partial Class frmCashDetail
         '
         'frmCashDetail
         '
-        Me.ClientSize = New System.Drawing.Size(1000, 640)
+        Me.ClientSize = New System.Drawing.Size(1000, 760)
         Me.Controls.Add(Me.DetailGrid)
         Me.Controls.Add(Me.LayoutPanel)
         Me.Name = "frmCashDetail"
