@@ -595,8 +595,8 @@ Partial Class frmCashMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(1193, 750)
-        Me.Controls.Add(Me.GB_Main)
         Me.Controls.Add(Me.StatusPanel)
+        Me.Controls.Add(Me.GB_Main)
         Me.Controls.Add(Me.Mtb_Main)
         Me.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MaximizeBox = False
