@@ -32,6 +32,8 @@ Namespace Global.Support
 
         Public Structure SessionFlags
             Public Active As Integer
+            ''' <summary>The signed-in user's id, written into the cash records the user saves.</summary>
+            Public UserId As Integer
         End Structure
 
         ''' <summary>
@@ -44,6 +46,13 @@ Namespace Global.Support
             ''' The company whose records the windows list.
             ''' </summary>
             Public MasterCompanyId As Integer
+            ''' <summary>The company whose cash records the cash window numbers and saves.</summary>
+            Public CompanyId As Integer
+            ''' <summary>Above 0, a line added in the cash window goes to the slip totals at once.</summary>
+            Public PrintLevel As Integer
+            ''' <summary>The till shift and the store whose cash sales the cash list shows.</summary>
+            Public CurrentShift As Integer
+            Public StoreID As Integer
         End Structure
 
         Public Structure ReceiptRecord
@@ -124,6 +133,11 @@ Namespace Global.Support
             Public Sequence As Byte
             Public Count As Integer
             Public IsDeleted As Boolean
+            ''' <summary>The cash window's last position flags and its total calculation mode (0 to 3).</summary>
+            Public LastPosition As Byte
+            Public CalculationMode As Integer
+            ''' <summary>Which bills the cash list's bill search shows.</summary>
+            Public PBrowseFlag As Byte
             ''' <summary>
             ''' The settings row as DatabaseModule.LoadSettings reads it, one field per column in its order.
             ''' </summary>

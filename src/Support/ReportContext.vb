@@ -9,6 +9,22 @@ Friend NotInheritable Class ReportContext
     Friend Shared ReadOnly ActiveDocument As New OpenWindows()
 
     Partial Friend NotInheritable Class OpenWindows
+        ''' <summary>
+        ''' The dialog window that a window opens next (Instance) and the document that a report reads
+        ''' (Current): each is Nothing until the program sets one.
+        ''' </summary>
+        Friend Property Instance As Form
+        Friend Property Current As Object
+
+        ''' <summary>
+        ''' The receipt settings, the receipt rows and the receipt and settings windows that the cash
+        ''' receipts read. None of them is part of this source: each is Nothing until the program
+        ''' sets one.
+        ''' </summary>
+        Friend Property Settings As Object
+        Friend Property ReceiptData As Object
+        Friend Property frmConfiguracion As Object
+        Friend Property frmRecibo As Object
     End Class
 End Class
 End Namespace
