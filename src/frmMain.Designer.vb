@@ -36,6 +36,7 @@ Partial Class frmMain
     Friend WithEvents pnlPageBody As System.Windows.Forms.Panel
     Friend WithEvents pnlFooter As System.Windows.Forms.Panel
     Friend WithEvents stbChangeStyle As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents TitleLabel As DevComponents.DotNetBar.LabelItem
     Friend WithEvents btnStyleBlack As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents btnStyleBlue As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents btnStyleSilver As DevComponents.DotNetBar.ButtonItem
@@ -123,6 +124,7 @@ Partial Class frmMain
         Me.ButtonItem1 = New DevComponents.DotNetBar.ButtonItem()
         Me.statusBar = New DevComponents.DotNetBar.Bar()
         Me.lblDeveloper = New DevComponents.DotNetBar.LabelItem()
+        Me.TitleLabel = New DevComponents.DotNetBar.LabelItem()
         Me.lblHtml = New DevComponents.DotNetBar.LabelItem()
         Me.lblEmail = New DevComponents.DotNetBar.LabelItem()
         Me.lblLineID = New DevComponents.DotNetBar.LabelItem()
@@ -581,11 +583,15 @@ Partial Class frmMain
         'statusBar
         '
         Me.statusBar.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.statusBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.lblDeveloper, Me.lblHtml, Me.lblEmail, Me.lblLineID, Me.lblDB})
+        Me.statusBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.TitleLabel, Me.lblDeveloper, Me.lblHtml, Me.lblEmail, Me.lblLineID, Me.lblDB})
         Me.statusBar.Location = New System.Drawing.Point(0, 692)
         Me.statusBar.Name = "statusBar"
         Me.statusBar.Size = New System.Drawing.Size(1100, 28)
         Me.statusBar.TabIndex = 1
+        '
+        'TitleLabel
+        '
+        Me.TitleLabel.Name = "TitleLabel"
         '
         'lblDeveloper
         '

@@ -25,9 +25,9 @@ Partial Friend NotInheritable Class ReportContext
 
         ''' <summary>
         ''' The window of the signed-in user's session while one is open, Nothing otherwise; the main
-        ''' window unloads it when it closes.
+        ''' window unloads it when it closes. Its callers reach the session's members late-bound.
         ''' </summary>
-        Friend Property currentUser As Form
+        Friend Property currentUser As Object
     End Class
 End Class
 End Namespace
