@@ -168,7 +168,7 @@ Public Class arBarcodeElephantA7
                 .PaperWidth = MillimetersToInches(59.4)
             End With
 
-            Select Case ReportContext.ActiveDocument.BarcodeForm.cboBarcodeType.SelectedIndex
+            Select Case ReportContext.ActiveDocument.BarcodeForm.BarcodeTypeCombo.SelectedIndex
                 Case 0
                     Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.Code39
                 Case 1
@@ -190,31 +190,31 @@ Public Class arBarcodeElephantA7
 
         lastitem = 0
 
-        For i = 0 To ReportContext.ActiveDocument.BarcodeForm.dgvItems.RowCount - 1
-            lastitem = lastitem + ReportContext.ActiveDocument.BarcodeForm.dgvItems.Rows(i).Cells(3).Value
+        For i = 0 To ReportContext.ActiveDocument.BarcodeForm.listBarcode.RowCount - 1
+            lastitem = lastitem + ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(i).Cells(3).Value
         Next
 
-        lastitem = CInt(lastitem + CDbl(ReportContext.ActiveDocument.BarcodeForm.txtStartPosition.Text) - 1)
-        yposition = CInt(ReportContext.ActiveDocument.BarcodeForm.dgvItems.Rows(0).Cells(3).Value)
+        lastitem = CInt(lastitem + CDbl(ReportContext.ActiveDocument.BarcodeForm.BeginA7ComboBox.Text) - 1)
+        yposition = CInt(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(0).Cells(3).Value)
         header = 1
 
     End Sub
 
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
 
-        If ReportContext.ActiveDocument.BarcodeForm.dgvItems.RowCount <= 0 Then
+        If ReportContext.ActiveDocument.BarcodeForm.listBarcode.RowCount <= 0 Then
 
-        ElseIf currentrow >= CDbl(ReportContext.ActiveDocument.BarcodeForm.txtStartPosition.Text) Then
+        ElseIf currentrow >= CDbl(ReportContext.ActiveDocument.BarcodeForm.BeginA7ComboBox.Text) Then
             PrintSticker()
-            Barcode1.Text = CStr(ReportContext.ActiveDocument.BarcodeForm.dgvItems.Rows(header - 1).Cells(0).Value)
-            txtProductName.Text = CStr(ReportContext.ActiveDocument.BarcodeForm.dgvItems.Rows(header - 1).Cells(1).Value)
-            txtPriceCash.Text = "Price " & Format(CDbl(ReportContext.ActiveDocument.BarcodeForm.dgvItems.Rows(header - 1).Cells(2).Value), "#,##0.00") & " Baht"
+            Barcode1.Text = CStr(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(header - 1).Cells(0).Value)
+            txtProductName.Text = CStr(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(header - 1).Cells(1).Value)
+            txtPriceCash.Text = "Price " & Format(CDbl(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(header - 1).Cells(2).Value), "#,##0.00") & " Baht"
 
             yposition = yposition - 1
             If yposition = 0 Then
                 header = header + 1
-                If header <= ReportContext.ActiveDocument.BarcodeForm.dgvItems.RowCount Then
-                    yposition = CInt(ReportContext.ActiveDocument.BarcodeForm.dgvItems.Rows(header - 1).Cells(3).Value)
+                If header <= ReportContext.ActiveDocument.BarcodeForm.listBarcode.RowCount Then
+                    yposition = CInt(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(header - 1).Cells(3).Value)
                 End If
             End If
 
@@ -226,7 +226,7 @@ Public Class arBarcodeElephantA7
             End If
 
             If System.IO.File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-                If ReportContext.ActiveDocument.BarcodeForm.chkShowLogo.Checked Then
+                If ReportContext.ActiveDocument.BarcodeForm.ShowLogoCheckBox.Checked Then
                     Picture1.Image = System.Drawing.Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                     Picture1.Sizing = DataDynamics.ActiveReports.SizeModes.Zoom
                     Picture1.Visible = True

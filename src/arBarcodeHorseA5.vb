@@ -133,13 +133,13 @@ Private WithEvents lblDemo As DataDynamics.ActiveReports.Label
 
         ' Positions before the start position only hide name and price. Barcode text stays empty
         ' because ReportStart cleared it and blanks always come before the first label.
-        If MaxRecordsPerPage >= Val(Support.ReportContext.ActiveDocument.oStore.txtStartPosition.Text) Then
+        If MaxRecordsPerPage >= Val(Support.ReportContext.ActiveDocument.oStore.BeginA5ComboBox.Text) Then
             setAllMarks()
             ' HorizontalOffset is a 1-based row index. Cells 0 to 3 hold barcode, name, price and
             ' copy count.
-            Me.Barcode1.Text = CStr(Support.ReportContext.ActiveDocument.oStore.dgvProducts.Rows(HorizontalOffset - 1).Cells(0).Value)
-            txtProductName.Text = CStr(Support.ReportContext.ActiveDocument.oStore.dgvProducts.Rows(HorizontalOffset - 1).Cells(1).Value)
-            txtPriceCash.Text = "" & Format(CDbl(Support.ReportContext.ActiveDocument.oStore.dgvProducts.Rows(HorizontalOffset - 1).Cells(2).Value), "0.00") & ""
+            Me.Barcode1.Text = CStr(Support.ReportContext.ActiveDocument.oStore.listBarcode.Rows(HorizontalOffset - 1).Cells(0).Value)
+            txtProductName.Text = CStr(Support.ReportContext.ActiveDocument.oStore.listBarcode.Rows(HorizontalOffset - 1).Cells(1).Value)
+            txtPriceCash.Text = "" & Format(CDbl(Support.ReportContext.ActiveDocument.oStore.listBarcode.Rows(HorizontalOffset - 1).Cells(2).Value), "0.00") & ""
 
             If Support.AppFlags.IsQuietMode Then
                 lblDemo.Text = ""
@@ -154,8 +154,8 @@ Private WithEvents lblDemo As DataDynamics.ActiveReports.Label
             ' FetchData ends the report.
             If C = 0 Then
                 HorizontalOffset += 1
-                If HorizontalOffset <= Support.ReportContext.ActiveDocument.oStore.dgvProducts.RowCount Then
-                    C = CInt(Support.ReportContext.ActiveDocument.oStore.dgvProducts.Rows(HorizontalOffset - 1).Cells(3).Value)
+                If HorizontalOffset <= Support.ReportContext.ActiveDocument.oStore.listBarcode.RowCount Then
+                    C = CInt(Support.ReportContext.ActiveDocument.oStore.listBarcode.Rows(HorizontalOffset - 1).Cells(3).Value)
                 End If
             End If
         Else
@@ -187,7 +187,7 @@ Private WithEvents lblDemo As DataDynamics.ActiveReports.Label
         End With
 
         ' Any other value keeps the designer's Code_128_C style.
-        Select Case Support.ReportContext.ActiveDocument.oStore.oNormalSettings.cBarCodeToPrint
+        Select Case Support.ReportContext.ActiveDocument.oStore.BarcodeTypeCombo.SelectedIndex
             Case 0
                 Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.EAN_13
             Case 1
@@ -205,14 +205,14 @@ Private WithEvents lblDemo As DataDynamics.ActiveReports.Label
 
         Dim k As Integer
 
-        For k = 0 To Support.ReportContext.ActiveDocument.oStore.dgvProducts.RowCount - 1
-            componentSpacing = CInt(componentSpacing + Support.ReportContext.ActiveDocument.oStore.dgvProducts.Rows(k).Cells(3).Value)
+        For k = 0 To Support.ReportContext.ActiveDocument.oStore.listBarcode.RowCount - 1
+            componentSpacing = CInt(componentSpacing + Support.ReportContext.ActiveDocument.oStore.listBarcode.Rows(k).Cells(3).Value)
         Next k
         ' Total positions are all copy counts plus the blank slots before the start position. For
         ' example, copies 2 and 3 with start 4 give 5 + 3 = 8 records, the first 3 of them blank.
-        componentSpacing = CInt(componentSpacing + Val(Support.ReportContext.ActiveDocument.oStore.txtStartPosition.Text) - 1)
+        componentSpacing = CInt(componentSpacing + Val(Support.ReportContext.ActiveDocument.oStore.BeginA5ComboBox.Text) - 1)
         ' Assumes at least one product row. C holds the copies still to print for the current row.
-        C = CInt(Support.ReportContext.ActiveDocument.oStore.dgvProducts.Rows(0).Cells(3).Value)
+        C = CInt(Support.ReportContext.ActiveDocument.oStore.listBarcode.Rows(0).Cells(3).Value)
         HorizontalOffset = 1
     End Sub
 
