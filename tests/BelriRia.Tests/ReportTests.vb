@@ -1,0 +1,48 @@
+Imports System.IO
+Imports DataDynamics.ActiveReports.Export.Pdf
+
+''' <summary>
+''' The A5 label report run over a small product table in the barcode window's grid, and its PDF
+''' export.
+''' </summary>
+Public Class ReportTests
+    Implements IDisposable
+
+    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _form As frmBarcodeMain = Global.BelriRia.My.MyProject.Forms.frmBarcodeMain
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Global.BelriRia.My.MyProject.Forms.frmBarcodeMain = Nothing
+        File.Delete(_path)
+    End Sub
+
+    <Fact>
+    Public Sub A5LabelsExportToPdfWithEachCopysValues()
+        Dim products As New DataTable()
+        products.Columns.Add("Code")
+        products.Columns.Add("Name")
+        products.Columns.Add("Price", GetType(Double))
+        products.Columns.Add("Qty", GetType(Integer))
+        products.Rows.Add("8850001", "Green Tea", 25.5, 2)
+        products.Rows.Add("8850002", "Jasmine Rice", 120.0, 1)
+        _form.listBarcode.AllowUserToAddRows = False
+        _form.listBarcode.BindingContext = New System.Windows.Forms.BindingContext()
+        _form.listBarcode.DataSource = products
+        _form.BeginA5ComboBox.Items.Add("1")
+        _form.BeginA5ComboBox.SelectedIndex = 0
+
+        Dim report As New arBarcodeHorseA5()
+        report.Run()
+        Call New PdfExport().Export(report.Document, _path)
+
+        ' The labels' text is written as PDF text: one label per copy, then the fetch loop ends.
+        Dim pdf As String = File.ReadAllText(_path, Text.Encoding.GetEncoding(28591))
+        Assert.Equal(2, CountOf(pdf, "(Green Tea) Tj"))
+        Assert.Equal(1, CountOf(pdf, "(Jasmine Rice) Tj"))
+        Assert.Equal(1, CountOf(pdf, "(120.00) Tj"))
+    End Sub
+
+    Private Shared Function CountOf(ByVal text As String, ByVal part As String) As Integer
+        Return (text.Length - text.Replace(part, "").Length) \ part.Length
+    End Function
+End Class
