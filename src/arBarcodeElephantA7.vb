@@ -65,7 +65,6 @@ Public Class arBarcodeElephantA7
         'Picture1
         '
         Me.Picture1.Height = 0.5!
-        Me.Picture1.ImageData = CType(resources.GetObject("Picture1.ImageData"), System.IO.Stream)
         Me.Picture1.Left = 1.6!
         Me.Picture1.Name = "Picture1"
         Me.Picture1.Sizing = DataDynamics.ActiveReports.SizeModes.Stretch

@@ -60,6 +60,7 @@ Partial Class frmBarcodeMain
         Me.BarcodeStyleComboBox = New System.Windows.Forms.ComboBox()
         Me.BarcodeBoxComboBox = New System.Windows.Forms.ComboBox()
         Me.BarcodeShapeComboBox = New System.Windows.Forms.ComboBox()
+        Me.BarcodeTypeCombo = New System.Windows.Forms.ComboBox()
         Me.ShowLogoCheckBox = New System.Windows.Forms.CheckBox()
         Me.PreviewButton = New System.Windows.Forms.Button()
         Me.lblAlignment = New System.Windows.Forms.Label()
@@ -623,6 +624,7 @@ Partial Class frmBarcodeMain
         Me.HeaderControl.Controls.Add(Me.ChangeToScanCheck, 6, 1)
         Me.HeaderControl.Controls.Add(Me.cmbCatagoryFilter, 7, 1)
         Me.HeaderControl.Controls.Add(Me.ItemsBindingNavigator, 8, 1)
+        Me.HeaderControl.Controls.Add(Me.BarcodeTypeCombo, 9, 1)
         '
         'CaptionLabel
         '
@@ -700,6 +702,12 @@ Partial Class frmBarcodeMain
         Me.BarcodeBoxComboBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BarcodeBoxComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.BarcodeBoxComboBox.Name = "BarcodeBoxComboBox"
+        '
+        'BarcodeTypeCombo
+        '
+        Me.BarcodeTypeCombo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BarcodeTypeCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.BarcodeTypeCombo.Name = "BarcodeTypeCombo"
         '
         'BarcodeShapeComboBox
         '
