@@ -2,22 +2,12 @@ Partial Public Class arReceiptNormal3
 	Inherits DataDynamics.ActiveReports.ActiveReport
 
 	Private WithEvents CrossSectionBox1 As DataDynamics.ActiveReports.CrossSectionBox
-	Private WithEvents Line3 As DataDynamics.ActiveReports.Line
-	Private WithEvents CrossSectionLine1 As DataDynamics.ActiveReports.CrossSectionLine
-	Private WithEvents CrossSectionLine2 As DataDynamics.ActiveReports.CrossSectionLine
-	Private WithEvents CrossSectionLine3 As DataDynamics.ActiveReports.CrossSectionLine
-	Private WithEvents CrossSectionLine4 As DataDynamics.ActiveReports.CrossSectionLine
-	Private WithEvents CrossSectionLine6 As DataDynamics.ActiveReports.CrossSectionLine
 	Private WithEvents TxtTaxIncome As DataDynamics.ActiveReports.TextBox
 	Private WithEvents TxtNetDiscount As DataDynamics.ActiveReports.TextBox
 	Private WithEvents TxtNetTotal As DataDynamics.ActiveReports.TextBox
-	Private WithEvents Label29 As DataDynamics.ActiveReports.Label
-	Private WithEvents LblTaxType As DataDynamics.ActiveReports.Label
-	Private WithEvents Label49 As DataDynamics.ActiveReports.Label
 	Private WithEvents TxtGrandTotal As DataDynamics.ActiveReports.TextBox
 	Private WithEvents TxtSumDiscount As DataDynamics.ActiveReports.TextBox
 	Private WithEvents TxtSpecialDiscount As DataDynamics.ActiveReports.TextBox
-	Private WithEvents Line1 As DataDynamics.ActiveReports.Line
 
 	Private Sub OnDetailFetch(ByVal a As Object, ByVal b As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
 		_detailCount = _detailCount + Support.ConstantTable.ReadInt32(233580)

@@ -2,47 +2,15 @@ Partial Public Class arReceiptTaxA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
     Private WithEvents TxtNetDiscount As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Line41 As DataDynamics.ActiveReports.Line
-    Private WithEvents LblTaxType As DataDynamics.ActiveReports.Label
-    Private WithEvents CrossSectionLine1 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine2 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine3 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine4 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine5 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine6 As DataDynamics.ActiveReports.CrossSectionLine
     Private WithEvents LblCustomerTaxId As DataDynamics.ActiveReports.Label
     Private WithEvents TxtCustomerTaxId As DataDynamics.ActiveReports.TextBox
     Private WithEvents LblBusinessTaxId As DataDynamics.ActiveReports.Label
-    Private WithEvents Line5 As DataDynamics.ActiveReports.Line
-    Private WithEvents BarcodeInvoiceId As DataDynamics.ActiveReports.Barcode
-    Private WithEvents PageNoFmReportInfo As DataDynamics.ActiveReports.ReportInfo
-    Private WithEvents Label46 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label45 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label44 As DataDynamics.ActiveReports.Label
-    Private WithEvents LblPayeeName As DataDynamics.ActiveReports.Label
-    Private WithEvents Line36 As DataDynamics.ActiveReports.Line
-    Private WithEvents Label2 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line37 As DataDynamics.ActiveReports.Line
     Private WithEvents LblAuthorizedName As DataDynamics.ActiveReports.Label
-    Private WithEvents Label19 As DataDynamics.ActiveReports.Label
-    Private WithEvents LblPrintDateReceipt As DataDynamics.ActiveReports.Label
-    Private WithEvents Line4 As DataDynamics.ActiveReports.Line
-    Private WithEvents Label33 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label42 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label43 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line6 As DataDynamics.ActiveReports.Line
     Private WithEvents TxtReferenceDoc As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Line8 As DataDynamics.ActiveReports.Line
-    Private WithEvents Line9 As DataDynamics.ActiveReports.Line
     Private WithEvents PicAuthorized As DataDynamics.ActiveReports.Picture
     Private WithEvents PicPayee As DataDynamics.ActiveReports.Picture
-    Private WithEvents Label1 As DataDynamics.ActiveReports.Label
     Private WithEvents TxtCondition As DataDynamics.ActiveReports.TextBox
     Private WithEvents TxtInvoiceId As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Shape1 As DataDynamics.ActiveReports.Shape
-    Private WithEvents Label5 As DataDynamics.ActiveReports.Label
-    Private WithEvents Shape4 As DataDynamics.ActiveReports.Shape
-    Private WithEvents Label18 As DataDynamics.ActiveReports.Label
     ''' <summary>
     ''' Shared, so the count is kept across every instance of this report in the process, not reset
     ''' per report object.

@@ -1,5 +1,4 @@
 Partial Public Class arReceiptTaxA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private WithEvents PageFooter1 As DataDynamics.ActiveReports.PageFooter
 End Class

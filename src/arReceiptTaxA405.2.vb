@@ -5,6 +5,5 @@ Partial Public Class arReceiptTaxA405
     ''' <summary>
     ''' WithEvents lets Handles clauses bind this footer's events; reassignment rewires them.
     ''' </summary>
-    Private WithEvents PageFooter1 As DataDynamics.ActiveReports.PageFooter
 #End Region
 End Class

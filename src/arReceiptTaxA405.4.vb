@@ -3,53 +3,20 @@ Option Explicit On
 Partial Public Class arReceiptTaxA405
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private WithEvents CrossSectionLine1 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine2 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine3 As DataDynamics.ActiveReports.CrossSectionLine
     Private WithEvents CrossSectionLine4 As DataDynamics.ActiveReports.CrossSectionLine
     Private WithEvents Label1 As DataDynamics.ActiveReports.Label
     Private WithEvents TextBox1 As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Label2 As DataDynamics.ActiveReports.Label
     Private WithEvents Line1 As DataDynamics.ActiveReports.Line
     Private WithEvents Barcode1 As DataDynamics.ActiveReports.Barcode
     Private WithEvents ReportInfo1 As DataDynamics.ActiveReports.ReportInfo
-    Private WithEvents Label3 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label4 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label5 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label6 As DataDynamics.ActiveReports.Label
     Private WithEvents TextBox2 As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Line2 As DataDynamics.ActiveReports.Line
     Private WithEvents Line3 As DataDynamics.ActiveReports.Line
     Private WithEvents Picture1 As DataDynamics.ActiveReports.Picture
-    Private WithEvents Label7 As DataDynamics.ActiveReports.Label
     Private WithEvents TextBox3 As DataDynamics.ActiveReports.TextBox
     Private WithEvents TextBox4 As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Shape1 As DataDynamics.ActiveReports.Shape
-    Private WithEvents Label8 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label9 As DataDynamics.ActiveReports.Label
-    Private WithEvents Shape2 As DataDynamics.ActiveReports.Shape
-    Private WithEvents Label10 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label11 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label12 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label13 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line4 As DataDynamics.ActiveReports.Line
     Private WithEvents Label14 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label15 As DataDynamics.ActiveReports.Label
     Private WithEvents TextBox5 As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Line5 As DataDynamics.ActiveReports.Line
-    Private WithEvents CrossSectionLine5 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents Line6 As DataDynamics.ActiveReports.Line
-    Private WithEvents Line7 As DataDynamics.ActiveReports.Line
-    Private WithEvents Line8 As DataDynamics.ActiveReports.Line
-    Private WithEvents Label16 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line9 As DataDynamics.ActiveReports.Line
     Private WithEvents Picture2 As DataDynamics.ActiveReports.Picture
-    Private WithEvents Label17 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label18 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label19 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label20 As DataDynamics.ActiveReports.Label
-    Private WithEvents Shape3 As DataDynamics.ActiveReports.Shape
-    Private WithEvents Label21 As DataDynamics.ActiveReports.Label
 
     ''' <summary>
     ''' Runs on every fetch. _pageNumber carries over from one fetch to the next and is not reset in

@@ -2,36 +2,11 @@ Partial Public Class arReceiptTaxA407
     Inherits DataDynamics.ActiveReports.ActiveReport
 
     Private WithEvents NetDiscountTextBox As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Line41 As DataDynamics.ActiveReports.Line
-    Private WithEvents TaxTypeLabel As DataDynamics.ActiveReports.Label
-    Private WithEvents CrossSectionLine1 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine2 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine3 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine4 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine5 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine6 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CustomerTaxIdLabel As DataDynamics.ActiveReports.Label
-    Private WithEvents CustomerTaxIdTextBox As DataDynamics.ActiveReports.TextBox
-    Private WithEvents BusinessTaxIdLabel As DataDynamics.ActiveReports.Label
-    Private WithEvents Line5 As DataDynamics.ActiveReports.Line
-    Private WithEvents InvoiceIdBarcode As DataDynamics.ActiveReports.Barcode
-    Private WithEvents PageNoReportInfo As DataDynamics.ActiveReports.ReportInfo
-    Private WithEvents Label46 As DataDynamics.ActiveReports.Label
-    Private WithEvents AuthorizedNameLabel As DataDynamics.ActiveReports.Label
-    Private WithEvents Label19 As DataDynamics.ActiveReports.Label
     Private WithEvents ReferenceDocTextBox As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Line8 As DataDynamics.ActiveReports.Line
-    Private WithEvents Line9 As DataDynamics.ActiveReports.Line
-    Private WithEvents AuthorizedPicture As DataDynamics.ActiveReports.Picture
-    Private WithEvents Label1 As DataDynamics.ActiveReports.Label
     Private WithEvents ConditionTextBox As DataDynamics.ActiveReports.TextBox
     Private WithEvents InvoiceIdTextBox As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Shape1 As DataDynamics.ActiveReports.Shape
-    Private WithEvents Label5 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label18 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line7 As DataDynamics.ActiveReports.Line
 
-    Private Shared _defaultFlags As [Integer]
+    Private Shared _defaultFlags As Integer
 
     ''' <summary>
     ''' Each fetch adds 6 to the counter and ends the data once the counter passes _pageLimit. With

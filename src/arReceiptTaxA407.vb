@@ -79,7 +79,6 @@ Partial Public Class arReceiptTaxA407
     Friend WithEvents _label49 As DataDynamics.ActiveReports.Label
     Friend WithEvents _label30 As DataDynamics.ActiveReports.Label
     Friend WithEvents _specialDiscountLabel As DataDynamics.ActiveReports.Label
-    Friend WithEvents _netDiscountTextBox As DataDynamics.ActiveReports.TextBox
     Friend WithEvents _line41 As DataDynamics.ActiveReports.Line
     Friend WithEvents _taxTypeLabel As DataDynamics.ActiveReports.Label
     Friend WithEvents _crossSectionLine1 As DataDynamics.ActiveReports.CrossSectionLine
@@ -104,13 +103,10 @@ Partial Public Class arReceiptTaxA407
     Friend WithEvents _label46 As DataDynamics.ActiveReports.Label
     Friend WithEvents _authorizedNameLabel As DataDynamics.ActiveReports.Label
     Friend WithEvents _label19 As DataDynamics.ActiveReports.Label
-    Friend WithEvents _referenceDocTextBox As DataDynamics.ActiveReports.TextBox
     Friend WithEvents _line8 As DataDynamics.ActiveReports.Line
     Friend WithEvents _line9 As DataDynamics.ActiveReports.Line
     Friend WithEvents _authorizedPicture As DataDynamics.ActiveReports.Picture
     Friend WithEvents _label1 As DataDynamics.ActiveReports.Label
-    Friend WithEvents _conditionTextBox As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents _invoiceIdTextBox As DataDynamics.ActiveReports.TextBox
     Friend WithEvents _shape1 As DataDynamics.ActiveReports.Shape
     Friend WithEvents _label5 As DataDynamics.ActiveReports.Label
     Friend WithEvents _label18 As DataDynamics.ActiveReports.Label

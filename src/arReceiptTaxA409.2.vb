@@ -3,49 +3,21 @@ Option Explicit On
 Partial Public Class arReceiptTaxA409
 	Inherits DataDynamics.ActiveReports.ActiveReport
 
-	Private WithEvents Line41 As DataDynamics.ActiveReports.Line
     Private WithEvents _lblTaxType2 As DataDynamics.ActiveReports.Label
-    Private WithEvents CrossSectionLine1 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine2 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine3 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine4 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine5 As DataDynamics.ActiveReports.CrossSectionLine
-    Private WithEvents CrossSectionLine6 As DataDynamics.ActiveReports.CrossSectionLine
     Private WithEvents _lblCustomerTaxID As DataDynamics.ActiveReports.Label
     Private WithEvents _txtCustomerTaxID As DataDynamics.ActiveReports.TextBox
     Private WithEvents _lblBusinessTaxID As DataDynamics.ActiveReports.Label
-    Private WithEvents Line5 As DataDynamics.ActiveReports.Line
-    Private WithEvents BarcodeInvoiceID As DataDynamics.ActiveReports.Barcode
     Private WithEvents _txtReferenceDoc As DataDynamics.ActiveReports.TextBox
-    Private WithEvents Line8 As DataDynamics.ActiveReports.Line
-    Private WithEvents Label1 As DataDynamics.ActiveReports.Label
     Private WithEvents _txtCondition As DataDynamics.ActiveReports.TextBox
     Private WithEvents _txtInvoiceID As DataDynamics.ActiveReports.TextBox
     Private WithEvents _picPayee As DataDynamics.ActiveReports.Picture
     Private WithEvents _picAuthorized As DataDynamics.ActiveReports.Picture
     Private WithEvents _lblPayeeName2 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label19 As DataDynamics.ActiveReports.Label
     Private WithEvents _lblAuthorizedName As DataDynamics.ActiveReports.Label
     Private WithEvents _txtBusiness As DataDynamics.ActiveReports.TextBox
     Private WithEvents _lblPayCheque As DataDynamics.ActiveReports.Label
     Private WithEvents _pageNoFMReportInfo As DataDynamics.ActiveReports.ReportInfo
-    Private WithEvents Label46 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label44 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line36 As DataDynamics.ActiveReports.Line
     Private WithEvents _lblPrintDateReceipt As DataDynamics.ActiveReports.Label
-    Private WithEvents Line4 As DataDynamics.ActiveReports.Line
-    Private WithEvents Label33 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line9 As DataDynamics.ActiveReports.Line
-    Private WithEvents Label18 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line2 As DataDynamics.ActiveReports.Line
-    Private WithEvents Line6 As DataDynamics.ActiveReports.Line
-    Private WithEvents Label2 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label5 As DataDynamics.ActiveReports.Label
-    Private WithEvents Label20 As DataDynamics.ActiveReports.Label
-    Private WithEvents Line7 As DataDynamics.ActiveReports.Line
-    Private WithEvents Line10 As DataDynamics.ActiveReports.Line
-    Private WithEvents Line11 As DataDynamics.ActiveReports.Line
-    Private WithEvents Shape1 As DataDynamics.ActiveReports.Shape
 
     ''' <summary>
     ''' Shared, so every instance of this report in the process reads and changes the same counter,

@@ -5,7 +5,6 @@ Partial Public Class arReceiptTaxA410
     Private WithEvents DateTextBox As DataDynamics.ActiveReports.TextBox
     Private WithEvents NumberTextBox As DataDynamics.ActiveReports.TextBox
     Private WithEvents NameTextBox As DataDynamics.ActiveReports.TextBox
-    Private WithEvents LogoPicture As DataDynamics.ActiveReports.Picture
     Private WithEvents AddressLabel As DataDynamics.ActiveReports.Label
     Private WithEvents TaxIdTextBox As DataDynamics.ActiveReports.TextBox
     Private WithEvents AmountTextBox As DataDynamics.ActiveReports.TextBox
@@ -17,7 +16,6 @@ Partial Public Class arReceiptTaxA410
     Private WithEvents HeaderShape As DataDynamics.ActiveReports.Shape
     Private WithEvents CustomerLabel As DataDynamics.ActiveReports.Label
     Private WithEvents InvoiceLabel As DataDynamics.ActiveReports.Label
-    Private WithEvents DueDateLabel As DataDynamics.ActiveReports.Label
     Private WithEvents DescriptionTextBox As DataDynamics.ActiveReports.TextBox
     Private WithEvents ItemLabel As DataDynamics.ActiveReports.Label
     Private WithEvents QuantityTextBox As DataDynamics.ActiveReports.TextBox
@@ -40,7 +38,6 @@ Partial Public Class arReceiptTaxA410
     Private WithEvents IbanLabel As DataDynamics.ActiveReports.Label
     Private WithEvents SwiftLabel As DataDynamics.ActiveReports.Label
     Private WithEvents VatNumberTextBox As DataDynamics.ActiveReports.TextBox
-    Private WithEvents VatLabel As DataDynamics.ActiveReports.Label
     Private WithEvents GrandTotalTextBox As DataDynamics.ActiveReports.TextBox
     Private WithEvents DiscountLabel As DataDynamics.ActiveReports.Label
     Private WithEvents ShippingLabel As DataDynamics.ActiveReports.Label

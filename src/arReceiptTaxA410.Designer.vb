@@ -4,7 +4,6 @@ Partial Public Class arReceiptTaxA410
 
     Private WithEvents PageHeaderSection As DataDynamics.ActiveReports.PageHeader
     Private WithEvents DetailSection As DataDynamics.ActiveReports.Detail
-    Friend WithEvents _pageFooter As DataDynamics.ActiveReports.PageFooter
     Friend WithEvents _headerInvoiceLabel As DataDynamics.ActiveReports.Label
     Friend WithEvents _businessNameBox As DataDynamics.ActiveReports.TextBox
     Friend WithEvents _taxIdBox As DataDynamics.ActiveReports.TextBox

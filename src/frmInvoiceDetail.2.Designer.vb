@@ -6,7 +6,6 @@ Partial Class frmInvoiceDetail
     Friend WithEvents DetailTab As DevComponents.DotNetBar.SuperTabItem
     Friend WithEvents ItemsTabPanel As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents ItemsTab As DevComponents.DotNetBar.SuperTabItem
-    Friend WithEvents SaveButton As System.Windows.Forms.Button
     Friend Shadows WithEvents CancelButton As System.Windows.Forms.Button
     Friend WithEvents PrintButton2 As System.Windows.Forms.Button
     Friend WithEvents DetailPanel As System.Windows.Forms.Panel

@@ -1,16 +1,8 @@
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents ChkPrintMoney As System.Windows.Forms.CheckBox
     Friend WithEvents TxtSignMoney As System.Windows.Forms.TextBox
     Friend WithEvents TxtCalDate As System.Windows.Forms.TextBox
-    Friend WithEvents ChkShowDetail As System.Windows.Forms.CheckBox
-    Friend WithEvents ChkPrintDescription As System.Windows.Forms.CheckBox
-    Friend WithEvents ChkManual As System.Windows.Forms.CheckBox
-    Friend WithEvents LblManual As System.Windows.Forms.Label
-    Friend WithEvents Label43 As System.Windows.Forms.Label
-    Friend WithEvents BtnMoveUp As System.Windows.Forms.Button
-    Friend WithEvents BtnMoveDown As System.Windows.Forms.Button
 
     Private Sub HandleKeyDown2(sender As Object, e As KeyEventArgs)
         ' Each case is an offset from a base key code read from the constant table, so changing

@@ -25,7 +25,6 @@ Partial Class frmInvoiceDetail
     Friend WithEvents UnitPriceLabel2 As System.Windows.Forms.Label
     Friend WithEvents TaxRateTextBox As System.Windows.Forms.TextBox
     Friend WithEvents TaxRateLabel As System.Windows.Forms.Label
-    Friend WithEvents DiscountTextBox As System.Windows.Forms.TextBox
     Friend WithEvents TotalTextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TotalAmountLabel As System.Windows.Forms.Label
     Friend WithEvents InvoiceNumberLabel As System.Windows.Forms.Label

@@ -3,7 +3,6 @@ Partial Class frmInvoiceDetail
 
     Friend WithEvents InvoiceNumberTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ConfirmButton As System.Windows.Forms.Button
-    Friend WithEvents CustomerNameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents CustomerNameLabel3 As System.Windows.Forms.Label
     Friend WithEvents TaxExemptCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents DiscountTextBox3 As System.Windows.Forms.TextBox

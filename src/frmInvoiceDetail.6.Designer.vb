@@ -1,7 +1,6 @@
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents QuantityTextBox As System.Windows.Forms.TextBox
     Friend WithEvents QuantityLabel As System.Windows.Forms.Label
     Friend WithEvents IsTaxableCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents DetailsTabPanel As DevComponents.DotNetBar.SuperTabControlPanel
