@@ -22,7 +22,6 @@ Partial Class frmBackupDB
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBackupDB))
         Me.CloseButton = New System.Windows.Forms.Button
         Me.BackupButton = New System.Windows.Forms.Button
         Me.SourceGroupBox = New System.Windows.Forms.GroupBox
@@ -63,7 +62,6 @@ Partial Class frmBackupDB
         Me.CloseButton.FlatAppearance.BorderColor = System.Drawing.Color.Silver
         Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.CloseButton.Font = New System.Drawing.Font("Arabic Transparent", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.CloseButton.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CloseButton.Location = New System.Drawing.Point(189, 189)
         Me.CloseButton.Name = "btnClose"
@@ -80,7 +78,6 @@ Partial Class frmBackupDB
         Me.BackupButton.FlatAppearance.BorderColor = System.Drawing.Color.Silver
         Me.BackupButton.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BackupButton.Font = New System.Drawing.Font("Arabic Transparent", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.BackupButton.Image = CType(resources.GetObject("btnBackup.Image"), System.Drawing.Image)
         Me.BackupButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.BackupButton.Location = New System.Drawing.Point(29, 189)
         Me.BackupButton.Name = "btnBackup"
@@ -121,7 +118,6 @@ Partial Class frmBackupDB
         'BrowseDestButton
         '
         Me.BrowseDestButton.BackColor = System.Drawing.Color.Transparent
-        Me.BrowseDestButton.Image = CType(resources.GetObject("btnBrowseDest.Image"), System.Drawing.Image)
         Me.BrowseDestButton.Location = New System.Drawing.Point(29, 111)
         Me.BrowseDestButton.Name = "btnBrowseDest"
         Me.BrowseDestButton.Size = New System.Drawing.Size(37, 24)
@@ -152,7 +148,6 @@ Partial Class frmBackupDB
         'BrowseSourceButton
         '
         Me.BrowseSourceButton.BackColor = System.Drawing.Color.Transparent
-        Me.BrowseSourceButton.Image = CType(resources.GetObject("btnBrowseSource.Image"), System.Drawing.Image)
         Me.BrowseSourceButton.Location = New System.Drawing.Point(29, 41)
         Me.BrowseSourceButton.Name = "btnBrowseSource"
         Me.BrowseSourceButton.Size = New System.Drawing.Size(37, 24)
@@ -249,7 +244,6 @@ Partial Class frmBackupDB
         '
         'LogoBox
         '
-        Me.LogoBox.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
         Me.LogoBox.Location = New System.Drawing.Point(443, 3)
         Me.LogoBox.Name = "PictureBox1"
         Me.LogoBox.Size = New System.Drawing.Size(54, 56)
@@ -326,7 +320,6 @@ Partial Class frmBackupDB
         Me.Controls.Add(Me.BackupButton)
         Me.Font = New System.Drawing.Font("Arabic Transparent", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False

@@ -22,7 +22,6 @@ Partial Class frmCompactDB
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCompactDB))
         Me.CloseButton = New System.Windows.Forms.Button()
         Me.CompactButton = New System.Windows.Forms.Button()
         Me.SourceGroupBox = New System.Windows.Forms.GroupBox()
@@ -45,7 +44,6 @@ Partial Class frmCompactDB
         Me.CloseButton.FlatAppearance.BorderColor = System.Drawing.SystemColors.ControlDark
         Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.CloseButton.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseButton.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CloseButton.Location = New System.Drawing.Point(354, 216)
         Me.CloseButton.Name = "btnClose"
@@ -62,7 +60,6 @@ Partial Class frmCompactDB
         Me.CompactButton.FlatAppearance.BorderColor = System.Drawing.SystemColors.ControlDark
         Me.CompactButton.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.CompactButton.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CompactButton.Image = CType(resources.GetObject("btnCompact.Image"), System.Drawing.Image)
         Me.CompactButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CompactButton.Location = New System.Drawing.Point(273, 216)
         Me.CompactButton.Name = "btnCompact"
@@ -88,7 +85,6 @@ Partial Class frmCompactDB
         'BrowseSourceButton
         '
         Me.BrowseSourceButton.BackColor = System.Drawing.SystemColors.Control
-        Me.BrowseSourceButton.Image = CType(resources.GetObject("btnBrowseSource.Image"), System.Drawing.Image)
         Me.BrowseSourceButton.Location = New System.Drawing.Point(298, 48)
         Me.BrowseSourceButton.Name = "btnBrowseSource"
         Me.BrowseSourceButton.Size = New System.Drawing.Size(96, 23)
@@ -167,7 +163,6 @@ Partial Class frmCompactDB
         Me.Controls.Add(Me.CompactButton)
         Me.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False

@@ -22,7 +22,6 @@ Partial Class frmDetail
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDetail))
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.DetailText = New System.Windows.Forms.TextBox()
         Me.CloseButton = New System.Windows.Forms.Button()
@@ -61,7 +60,6 @@ Partial Class frmDetail
         Me.CloseButton.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.CloseButton.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseButton.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CloseButton.Location = New System.Drawing.Point(510, 312)
         Me.CloseButton.Name = "btnClose"
@@ -78,7 +76,6 @@ Partial Class frmDetail
         Me.OkButton.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.OkButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.OkButton.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OkButton.Image = CType(resources.GetObject("btnOK.Image"), System.Drawing.Image)
         Me.OkButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.OkButton.Location = New System.Drawing.Point(159, 312)
         Me.OkButton.Name = "btnOK"
@@ -95,7 +92,6 @@ Partial Class frmDetail
         Me.FontButton.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.FontButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.FontButton.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FontButton.Image = CType(resources.GetObject("btnFont.Image"), System.Drawing.Image)
         Me.FontButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.FontButton.Location = New System.Drawing.Point(3, 312)
         Me.FontButton.Name = "btnFont"
@@ -118,7 +114,6 @@ Partial Class frmDetail
         Me.Controls.Add(Me.OkButton)
         Me.Controls.Add(Me.GroupBox1)
         Me.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False

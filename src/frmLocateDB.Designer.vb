@@ -22,7 +22,6 @@ Partial Class frmLocateDB
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmLocateDB))
         Me.MdbLocationGroup = New System.Windows.Forms.GroupBox()
         Me.BrowseButton = New System.Windows.Forms.Button()
         Me.MdbLocationBox = New System.Windows.Forms.TextBox()
@@ -59,7 +58,6 @@ Partial Class frmLocateDB
         'BrowseButton
         '
         Me.BrowseButton.BackColor = System.Drawing.Color.Transparent
-        Me.BrowseButton.Image = CType(resources.GetObject("btnBrowse.Image"), System.Drawing.Image)
         Me.BrowseButton.Location = New System.Drawing.Point(353, 21)
         Me.BrowseButton.Name = "btnBrowse"
         Me.BrowseButton.Size = New System.Drawing.Size(75, 26)
@@ -112,7 +110,6 @@ Partial Class frmLocateDB
         '
         'LogoBox
         '
-        Me.LogoBox.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
         Me.LogoBox.Location = New System.Drawing.Point(3, 3)
         Me.LogoBox.Name = "PictureBox1"
         Me.LogoBox.Size = New System.Drawing.Size(50, 50)
@@ -165,7 +162,6 @@ Partial Class frmLocateDB
         Me.CloseButton.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CloseButton.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseButton.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CloseButton.Location = New System.Drawing.Point(302, 349)
         Me.CloseButton.Name = "btnClose"
@@ -182,7 +178,6 @@ Partial Class frmLocateDB
         Me.SaveButton.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.SaveButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.SaveButton.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
         Me.SaveButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.SaveButton.Location = New System.Drawing.Point(218, 349)
         Me.SaveButton.Name = "btnSave"

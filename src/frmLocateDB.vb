@@ -5,6 +5,8 @@ Public Class frmLocateDB
     Dim sServer As String
     Dim strPath As String ' configuration file path
     Dim iniFile As New IniFile
+    Dim fntLbl As Font ' the labels' font
+    ReadOnly LocalPath As String = Application.StartupPath ' the program's folder, which holds Dbsource.ini
 
     Private Sub frmLocateDB_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Hide()

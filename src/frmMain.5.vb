@@ -9,7 +9,7 @@ Partial Public Class frmMain
 
 #Region "Events"
 
-    Private Sub OnLogoutClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnLogoutClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemLogUser.Click
         Dim bResponse As Byte
         Dim oActiveForm As frmStartControl
 
@@ -25,7 +25,7 @@ Partial Public Class frmMain
             ' reloaded only after it closes, so they follow the user who logged in.
             Dim loginResult As DialogResult = My.Forms.frmLogin.ShowDialog()
 
-            Call Me.LoadSettings()
+            Call DatabaseModule.LoadSettings()
             Call Me.InitializeBillForm()
 
             If Application.OpenForms.OfType(Of frmStartControl).Any = True Then
@@ -44,8 +44,12 @@ Partial Public Class frmMain
             End If
         End If
     End Sub
+
+    Private Sub DisposeForm(ByVal frm As Form)
+        frm.Dispose()
+    End Sub
     '
-    Private Sub OnUserMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnUserMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemUserData.Click
 
         AppFlags.InputRef = False
 
@@ -66,7 +70,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub OnProductMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnProductMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemProduct.Click
 
         AppFlags.InputRef = False
 
@@ -90,7 +94,7 @@ Partial Public Class frmMain
         Dim oProcess As Process = Process.Start("Help.chm")
     End Sub
 
-    Private Sub OnCustomerMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCustomerMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemCustomer.Click
         AppFlags.InputRef = False
 
         If Application.OpenForms.OfType(Of frmCustomer).Any = True Then
@@ -109,7 +113,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub OnSupplierMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSupplierMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemSupplier.Click
 
         AppFlags.InputRef = False
 
@@ -127,7 +131,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub OnEmployeeMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnEmployeeMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemEmployee.Click
 
         AppFlags.InputRef = False
 
@@ -146,7 +150,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub OnInvoiceMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnInvoiceMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemInvoice.Click
 
         AppFlags.InputRef = False
 

@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmMain
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OpenManual(sender As System.Object, e As System.EventArgs)
+    Private Sub OpenManual(sender As System.Object, e As System.EventArgs) Handles itemHelp.Click
         ' Process.Start with a bare string goes through the shell and may return Nothing when no
         ' new process is started.
         Dim blah As Process = Process.Start(StringTable2.GetString(177776))
@@ -23,7 +23,7 @@ Partial Public Class frmMain
             _isInitialized = ResourceReader.ReadInt32(82992) <> 0
         End If
         ' Stored under the same key string that SaveBooleanOption writes.
-        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148568), CStr(_isInitialized))
+        SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148568), CStr(_isInitialized))
     End Sub
 
     Private Sub SaveBooleanOption(ByVal x As Boolean)
@@ -40,52 +40,52 @@ Partial Public Class frmMain
         _iniConfig.Save(_configFilePath)
     End Sub
 
-    Private Sub ApplyStyleVariant1(sender As Object, e As System.EventArgs)
+    Private Sub ApplyStyleVariant1(sender As Object, e As System.EventArgs) Handles itemOffice2016.Click
         ' CByte throws OverflowException if the stored value is outside 0 to 255. The index is set
         ' before ApplyThemeSettings uses it and is written to settings only after the theme is
         ' applied.
         _themeIndex = CByte(ResourceReader.ReadInt32(82996))
         ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83000), eStyle))
-        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+        SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
-    Private Sub ApplyStyleVariant2(sender As Object, e As System.EventArgs)
+    Private Sub ApplyStyleVariant2(sender As Object, e As System.EventArgs) Handles itemOffice2010Blue.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83004))
         ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83008), eStyle))
-        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+        SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
-    Private Sub ApplyStyleVariant3(sender As Object, e As System.EventArgs)
+    Private Sub ApplyStyleVariant3(sender As Object, e As System.EventArgs) Handles itemOffice2007Blue.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83012))
         ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83016), eStyle))
-        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+        SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
-    Private Sub ApplyStyleVariant4(sender As Object, e As System.EventArgs)
+    Private Sub ApplyStyleVariant4(sender As Object, e As System.EventArgs) Handles itemMetro.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83020))
         ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83024), eStyle))
         ' This variant and variant 5 also restyle the status bar, unlike the other five.
         DocumentNumbering.Invoke(Me.statusBar, GiftWrapOptions.Invoke())
-        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+        SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
-    Private Sub ApplyStyleVariant5(sender As Object, e As System.EventArgs)
+    Private Sub ApplyStyleVariant5(sender As Object, e As System.EventArgs) Handles itemMobile2014.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83028))
         ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83032), eStyle))
         DocumentNumbering.Invoke(Me.statusBar, GiftWrapOptions.Invoke())
-        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+        SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
-    Private Sub ApplyStyleVariant6(sender As Object, e As System.EventArgs)
+    Private Sub ApplyStyleVariant6(sender As Object, e As System.EventArgs) Handles itemVS2012Light.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83036))
         ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83040), eStyle))
-        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+        SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
-    Private Sub ApplyStyleVariant7(sender As Object, e As System.EventArgs)
+    Private Sub ApplyStyleVariant7(sender As Object, e As System.EventArgs) Handles itemOffice2010Black.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83044))
         ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83048), eStyle))
-        SettingsModule.WriteSetting(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
+        SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
     ''' <summary>
@@ -93,48 +93,48 @@ Partial Public Class frmMain
     ''' the same colour for both.
     ''' </summary>
     Private Sub ApplyThemeSettings(ByVal btChangeSkin As Byte, ByVal c1 As System.Drawing.Color, ByVal c2 As System.Drawing.Color, ByRef rStyle As eStyle)
-        Me.styleManager.ManagerStyle = rStyle
-        LocationHolder.Invoke(Me.ribbonControl, c1)
+        Me.StyleManager1.ManagerStyle = rStyle
+        LocationHolder.Invoke(Me.RibbonControl1, c1)
         PurchaseHolder.Invoke(Me.barManager, c2)
-        Me.btnStyle1.Checked = ResourceReader.ReadInt32(83052) <> 0
-        Me.btnStyle2.Checked = ResourceReader.ReadInt32(83056) <> 0
-        Me.btnStyle3.Checked = ResourceReader.ReadInt32(83060) <> 0
-        Me.btnStyle4.Checked = ResourceReader.ReadInt32(83064) <> 0
-        Me.btnStyle5.Checked = ResourceReader.ReadInt32(83068) <> 0
-        Me.btnStyle6.Checked = ResourceReader.ReadInt32(83072) <> 0
-        Me.btnStyle7.Checked = ResourceReader.ReadInt32(83076) <> 0
+        Me.itemOffice2016.Checked = ResourceReader.ReadInt32(83052) <> 0
+        Me.itemOffice2010Blue.Checked = ResourceReader.ReadInt32(83056) <> 0
+        Me.itemOffice2007Blue.Checked = ResourceReader.ReadInt32(83060) <> 0
+        Me.itemMetro.Checked = ResourceReader.ReadInt32(83064) <> 0
+        Me.itemMobile2014.Checked = ResourceReader.ReadInt32(83068) <> 0
+        Me.itemVS2012Light.Checked = ResourceReader.ReadInt32(83072) <> 0
+        Me.itemOffice2010Black.Checked = ResourceReader.ReadInt32(83076) <> 0
         ' All seven buttons are set first and this block runs after, so the one matching case
         ' overrides its button; an index whose offset falls outside 0 to 6 matches no case and
         ' leaves the seven as just set.
         Select Case btChangeSkin - ResourceReader.ReadInt32(83080)
             Case 0
-                Me.btnStyle1.Checked = ResourceReader.ReadInt32(83084) <> 0
+                Me.itemOffice2016.Checked = ResourceReader.ReadInt32(83084) <> 0
             Case 1
-                Me.btnStyle2.Checked = ResourceReader.ReadInt32(83088) <> 0
+                Me.itemOffice2010Blue.Checked = ResourceReader.ReadInt32(83088) <> 0
             Case 2
-                Me.btnStyle3.Checked = ResourceReader.ReadInt32(83092) <> 0
+                Me.itemOffice2007Blue.Checked = ResourceReader.ReadInt32(83092) <> 0
             Case 3
-                Me.btnStyle4.Checked = ResourceReader.ReadInt32(83096) <> 0
+                Me.itemMetro.Checked = ResourceReader.ReadInt32(83096) <> 0
             Case 4
-                Me.btnStyle5.Checked = ResourceReader.ReadInt32(83100) <> 0
+                Me.itemMobile2014.Checked = ResourceReader.ReadInt32(83100) <> 0
             Case 5
-                Me.btnStyle6.Checked = ResourceReader.ReadInt32(83104) <> 0
+                Me.itemVS2012Light.Checked = ResourceReader.ReadInt32(83104) <> 0
             Case 6
-                Me.btnStyle7.Checked = ResourceReader.ReadInt32(83108) <> 0
+                Me.itemOffice2010Black.Checked = ResourceReader.ReadInt32(83108) <> 0
         End Select
     End Sub
 
-    Private Sub CloseDialogHandler(sender As Object, e As System.EventArgs)
+    Private Sub CloseDialogHandler(sender As Object, e As System.EventArgs) Handles itemAbout.Click
         ' ShowDialog blocks until the dialog closes. A closed modal form is hidden, not disposed,
         ' so this default instance is reused on the next call.
-        Dim result As DialogResult = My.Forms.frmConfirm.ShowDialog()
+        Dim result As DialogResult = My.Forms.frmSampleForm.ShowDialog()
     End Sub
 
     Private Sub ConfirmDialogHandler(sender As Object, e As System.EventArgs)
-        Dim result As DialogResult = My.Forms.frmConfirm.ShowDialog()
+        Dim result As DialogResult = My.Forms.frmSampleForm.ShowDialog()
     End Sub
 
-    Private Sub ShowQuotationWindow(sender As Object, e As System.EventArgs)
+    Private Sub ShowQuotationWindow(sender As Object, e As System.EventArgs) Handles itemQuotation.Click
         Dim frmDetail As frmQuotationDetail
         Dim frmQuotation, frmNewQuotation As frmQuotationMain
         ' The detail window takes precedence: while it is open it is brought forward and the main

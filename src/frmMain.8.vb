@@ -40,12 +40,12 @@ Partial Public Class frmMain
         _logFilePath = HardwareQuery.GetCombinedIdentifier()
     End Sub
 
-    Private Sub ConfirmPrint(sender As Object, e As EventArgs)
-        Dim result As DialogResult = frmModuleMain.ShowDialog
+    Private Sub ConfirmPrint(sender As Object, e As EventArgs) Handles itemSetupPrint.Click
+        Dim result As DialogResult = frmSetMargin.ShowDialog
 
     End Sub
 
-    Private Sub OpenInvoiceBill(sender As Object, e As EventArgs)
+    Private Sub OpenInvoiceBill(sender As Object, e As EventArgs) Handles itemINV.Click
         InvBtnVB = 0
         ' If the detail form is already open, it is focused instead of opening a second main list.
         If Application.OpenForms.OfType(Of frmInvBillDetail).Any Then
@@ -67,7 +67,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub OpenStartControl(sender As Object, e As EventArgs)
+    Private Sub OpenStartControl(sender As Object, e As EventArgs) Handles itemMetroUI.Click
         If Application.OpenForms.OfType(Of frmStartControl).Any Then
             With frmStartControl
                 .Focus()
@@ -82,12 +82,12 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub ConfirmCancel(sender As Object, e As EventArgs)
-        Dim Result As DialogResult = DesignFRM.ShowDialog()
+    Private Sub ConfirmCancel(sender As Object, e As EventArgs) Handles itemCompanySetup.Click
+        Dim Result As DialogResult = frmCompanySetup.ShowDialog()
     End Sub
 
 
-    Private Sub OpenCashDetail(sender As Object, e As EventArgs)
+    Private Sub OpenCashDetail(sender As Object, e As EventArgs) Handles itemCash.Click
         InvBtnVB = 0
         If Application.OpenForms.OfType(Of frmCashDetail).Any Then
             With frmCashDetail
@@ -109,11 +109,11 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ConfirmSave(sender As Object, e As EventArgs)
-        Dim Result As DialogResult = frmGetNumArab.ShowDialog()
+    Private Sub ConfirmSave(sender As Object, e As EventArgs) Handles itemBackup.Click
+        Dim Result As DialogResult = frmBackupDB.ShowDialog()
     End Sub
 
-    Private Sub OpenReceivedMain(sender As Object, e As EventArgs)
+    Private Sub OpenReceivedMain(sender As Object, e As EventArgs) Handles itemReceivedMain.Click
         InvBtnVB = 1
         If Application.OpenForms.OfType(Of frmReceivedMain).Any Then
             With frmReceivedMain
@@ -130,7 +130,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub OpenBarcodeMain(sender As Object, e As EventArgs)
+    Private Sub OpenBarcodeMain(sender As Object, e As EventArgs) Handles itemBarcode.Click
         InvBtnVB = 1
         If Application.OpenForms.OfType(Of frmBarcodeMain).Any Then
             With frmBarcodeMain
@@ -146,7 +146,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub ConfirmCloseAllFormsAndReset(sender As Object, e As EventArgs)
+    Private Sub ConfirmCloseAllFormsAndReset(sender As Object, e As EventArgs) Handles itemLocateDB.Click
         Dim Result As Byte
         ' Button2 makes No the default, so pressing Enter does not close the windows.
         Result = MessageBox.Show(StringTable2.GetString(177632), StringTable2.GetString(177739), MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
@@ -157,14 +157,14 @@ Partial Public Class frmMain
             ' ToList copies the list before disposing, because disposing removes forms from
             ' OpenForms while it is being read. Except keeps this main window open.
             FrmCLose.Except(ParameterArray).ToList.ForEach(Sub(OpenFrm) OpenFrm.Dispose())
-            Dim result1 As DialogResult = frmModuleMain.ShowDialog
+            Dim result1 As DialogResult = frmLocateDB.ShowDialog
             ' The old connection is closed before a new one replaces it, so it is not left open.
             If DatabaseModule.Connection.State = ConnectionState.Open Then DatabaseModule.Connection.Close()
             DatabaseModule.Connection = DatabaseModule.OpenConnection(DatabaseModule.LabelText)
         End If
     End Sub
 
-    Private Sub ConfirmCloseAllForms(sender As Object, e As EventArgs)
+    Private Sub ConfirmCloseAllForms(sender As Object, e As EventArgs) Handles itemCompact.Click
 
         Dim Result As Byte
         Result = MessageBox.Show(StringTable2.GetString(177632), StringTable2.GetString(177739), MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
@@ -172,7 +172,7 @@ Partial Public Class frmMain
             Dim FrmCLose = From FRM As Form In My.Application.OpenForms
             Dim ParameterArray() As Form = {Me}
             FrmCLose.Except(ParameterArray).ToList.ForEach(Sub(OpenFrm) OpenFrm.Dispose())
-            Dim result1 As DialogResult = frmModuleMain.ShowDialog()
+            Dim result1 As DialogResult = frmCompactDB.ShowDialog()
         End If
 
     End Sub

@@ -44,6 +44,8 @@ Partial Class frmMain
     Friend WithEvents btnStyleAqua As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents btnStyle2010Black As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents btnStyle2010Blue As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents barManager As DevComponents.DotNetBar.Bar
+    Friend WithEvents mnuClosedTabs As DevComponents.DotNetBar.ButtonItem
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
@@ -149,6 +151,8 @@ Partial Class frmMain
         Me.btnStyleAqua = New DevComponents.DotNetBar.ButtonItem()
         Me.btnStyle2010Black = New DevComponents.DotNetBar.ButtonItem()
         Me.btnStyle2010Blue = New DevComponents.DotNetBar.ButtonItem()
+        Me.barManager = New DevComponents.DotNetBar.Bar()
+        Me.mnuClosedTabs = New DevComponents.DotNetBar.ButtonItem()
         Me.RibbonControl1.SuspendLayout()
         Me.RibbonPanel1.SuspendLayout()
         Me.RibbonPanel5.SuspendLayout()
@@ -643,6 +647,13 @@ Partial Class frmMain
         Me.btnStyle2010Black.Text = "Style 2010 Black"
         Me.btnStyle2010Blue.Name = "btnStyle2010Blue"
         Me.btnStyle2010Blue.Text = "Style 2010 Blue"
+        '
+        'barManager and mnuClosedTabs: the style and window-setting handlers colour the one and
+        'show or hide the other; they are made but not placed.
+        '
+        Me.barManager.Name = "barManager"
+        Me.mnuClosedTabs.Name = "mnuClosedTabs"
+        Me.mnuClosedTabs.Text = "Closed Tabs"
         '
         'frmMain
         '

@@ -119,6 +119,11 @@ Partial Public Class frmMain
     Private _currentUserName As String
     Private _productCode As String
     Private _database As clsDataBase
+    ''' <summary>
+    ''' Which kind of bill window the menu opened last: 0 for the invoice bill and cash windows, 1
+    ''' for the received payments and barcode windows.
+    ''' </summary>
+    Private InvBtnVB As Byte
 
     ''' <summary>
     ''' Fields used by the form are created before InitializeComponent runs. Assigning the

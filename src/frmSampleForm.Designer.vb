@@ -22,7 +22,6 @@ Partial Class frmSampleForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSampleForm))
         Me.MainTabControl = New DevComponents.DotNetBar.SuperTabControl()
         Me.FirstTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.FirstTabItem = New DevComponents.DotNetBar.SuperTabItem()
@@ -143,7 +142,6 @@ Partial Class frmSampleForm
         '
         Me.FirstLinkLabel.AutoSize = True
         Me.FirstLinkLabel.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstLinkLabel.Image = CType(resources.GetObject("LinkLabel1.Image"), System.Drawing.Image)
         Me.FirstLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.FirstLinkLabel.Location = New System.Drawing.Point(400, 10)
         Me.FirstLinkLabel.Name = "LinkLabel1"
@@ -166,7 +164,6 @@ Partial Class frmSampleForm
         '
         Me.SecondLinkLabel.AutoSize = True
         Me.SecondLinkLabel.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SecondLinkLabel.Image = CType(resources.GetObject("LinkLabel2.Image"), System.Drawing.Image)
         Me.SecondLinkLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SecondLinkLabel.Location = New System.Drawing.Point(400, 10)
         Me.SecondLinkLabel.Name = "LinkLabel2"
@@ -197,7 +194,6 @@ Partial Class frmSampleForm
         'SecondPictureBox
         '
         Me.SecondPictureBox.Dock = System.Windows.Forms.DockStyle.Left
-        Me.SecondPictureBox.Image = CType(resources.GetObject("PictureBox2.Image"), System.Drawing.Image)
         Me.SecondPictureBox.Location = New System.Drawing.Point(0, 0)
         Me.SecondPictureBox.Name = "PictureBox2"
         Me.SecondPictureBox.Size = New System.Drawing.Size(30, 65)
@@ -217,7 +213,6 @@ Partial Class frmSampleForm
         'FirstPictureBox
         '
         Me.FirstPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.FirstPictureBox.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
         Me.FirstPictureBox.Location = New System.Drawing.Point(0, 0)
         Me.FirstPictureBox.Name = "PictureBox1"
         Me.FirstPictureBox.Size = New System.Drawing.Size(978, 535)
@@ -232,7 +227,6 @@ Partial Class frmSampleForm
         Me.ClientSize = New System.Drawing.Size(978, 629)
         Me.Controls.Add(Me.MainTabControl)
         Me.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False

@@ -7,7 +7,6 @@ Partial Public Class frmStartControl
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmStartControl))
         Me.slidePanel1 = New DevComponents.DotNetBar.Controls.SlidePanel()
         Me.itemPanel1 = New DevComponents.DotNetBar.ItemPanel()
         Me.itemContainer1 = New DevComponents.DotNetBar.ItemContainer()
@@ -84,7 +83,6 @@ Partial Public Class frmStartControl
         'tileSales
         '
         Me.tileSales.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileSales.Image = CType(resources.GetObject("tileSales.Image"), System.Drawing.Image)
         Me.tileSales.Name = "tileSales"
         Me.tileSales.SymbolColor = System.Drawing.Color.Empty
         Me.tileSales.Text = "SALES"
@@ -104,7 +102,6 @@ Partial Public Class frmStartControl
         'tilePurchases
         '
         Me.tilePurchases.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tilePurchases.Image = CType(resources.GetObject("tilePurchases.Image"), System.Drawing.Image)
         Me.tilePurchases.Name = "tilePurchases"
         Me.tilePurchases.SymbolColor = System.Drawing.Color.Empty
         Me.tilePurchases.Text = "PURCHASES"
@@ -122,7 +119,6 @@ Partial Public Class frmStartControl
         'tileStockManagement
         '
         Me.tileStockManagement.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileStockManagement.Image = CType(resources.GetObject("tileStockManagement.Image"), System.Drawing.Image)
         Me.tileStockManagement.Name = "tileStockManagement"
         Me.tileStockManagement.SymbolColor = System.Drawing.Color.Empty
         Me.tileStockManagement.Text = "STOCK MGT"
@@ -142,7 +138,6 @@ Partial Public Class frmStartControl
         'tileConfiguration
         '
         Me.tileConfiguration.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileConfiguration.Image = CType(resources.GetObject("tileConfiguration.Image"), System.Drawing.Image)
         Me.tileConfiguration.Name = "tileConfiguration"
         Me.tileConfiguration.SymbolColor = System.Drawing.Color.Empty
         Me.tileConfiguration.Text = "CONFIGURATION"
@@ -162,7 +157,6 @@ Partial Public Class frmStartControl
         'tileReports
         '
         Me.tileReports.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileReports.Image = CType(resources.GetObject("tileReports.Image"), System.Drawing.Image)
         Me.tileReports.ImageIndent = New System.Drawing.Point(10, 0)
         Me.tileReports.ImageTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
         Me.tileReports.Name = "tileReports"
@@ -184,7 +178,6 @@ Partial Public Class frmStartControl
         'tileHelp
         '
         Me.tileHelp.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileHelp.Image = CType(resources.GetObject("tileHelp.Image"), System.Drawing.Image)
         Me.tileHelp.ImageIndent = New System.Drawing.Point(10, 0)
         Me.tileHelp.ImageTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
         Me.tileHelp.Name = "tileHelp"
@@ -206,7 +199,6 @@ Partial Public Class frmStartControl
         'tileAbout
         '
         Me.tileAbout.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileAbout.Image = CType(resources.GetObject("tileAbout.Image"), System.Drawing.Image)
         Me.tileAbout.ImageIndent = New System.Drawing.Point(10, 0)
         Me.tileAbout.ImageTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
         Me.tileAbout.Name = "tileAbout"
@@ -289,7 +281,6 @@ Partial Public Class frmStartControl
         '
         'Pic
         '
-        Me.Pic.Image = CType(resources.GetObject("Pic.Image"), System.Drawing.Image)
         Me.Pic.Location = New System.Drawing.Point(63, 7)
         Me.Pic.Name = "Pic"
         Me.Pic.Size = New System.Drawing.Size(31, 21)
@@ -329,7 +320,6 @@ Partial Public Class frmStartControl
         '
         'PicClose
         '
-        Me.PicClose.Image = CType(resources.GetObject("PicClose.Image"), System.Drawing.Image)
         Me.PicClose.Location = New System.Drawing.Point(98, 8)
         Me.PicClose.Name = "PicClose"
         Me.PicClose.Size = New System.Drawing.Size(31, 21)
@@ -369,7 +359,6 @@ Partial Public Class frmStartControl
         '
         'PicMaximize
         '
-        Me.PicMaximize.Image = CType(resources.GetObject("PicMaximize.Image"), System.Drawing.Image)
         Me.PicMaximize.Location = New System.Drawing.Point(63, 7)
         Me.PicMaximize.Name = "PicMaximize"
         Me.PicMaximize.Size = New System.Drawing.Size(31, 21)
