@@ -4,6 +4,14 @@ Imports Support
 Public Class frmBackupDB
     Private sFileDest As String
     Dim mFile As New IniFile
+    ' The settings file's section and key that hold the database path.
+    Private Const MC_DBConnection As String = "Database"
+    Private Const MC_DatabaseFileName As String = "Source"
+    ' The messages of a failed backup and the title of the source file dialog.
+    Private Const lg_WrongBackupDirectory As String = "The backup file there cannot be replaced. Please choose another folder."
+    Private Const lg_NotBackedup As String = "The database was not backed up."
+    Private Const lg_BackupError As String = " - Backup error"
+    Private Const lg_ChooseDB As String = "Choose the database file"
     Sub New()
 
         ' This call is required by the Windows Form Designer.
@@ -22,7 +30,7 @@ Public Class frmBackupDB
         Dim h As Date, i As Date, j As Date, k As Date, l As Date, m As Date
         ' A cancelled dialog leaves SelectedPath empty, which compares equal to Nothing here.
         If Not (BrowseFF.SelectedPath = Nothing) Then
-            sdest = FixTextForDB(SourceFileTextBox.Text)
+            sdest = CReplaceText(SourceFileTextBox.Text)
             dest = BrowseFF.SelectedPath
             ' Adds a trailing backslash so the file name joins on as a path.
             If Strings.Right(dest, 1) <> "\" Then dest = dest & "\"
@@ -166,8 +174,8 @@ Public Class frmBackupDB
             Do Until (dest.Length = fs.Length)
                 dest.WriteByte(CByte(fs.ReadByte()))
                 ' Gives a percentage from 0 to 100; for example, 512 of 2048 bytes read gives 25.
-                f.ProgressBar1.Value = CInt(fs.Position / fs.Length * 100)
-                f.ProgressBar1.Refresh()
+                f.BarCopyProgress.Value = CInt(fs.Position / fs.Length * 100)
+                f.BarCopyProgress.Refresh()
             Loop
             dest.Close()
             fs.Close()

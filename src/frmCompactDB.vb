@@ -5,6 +5,9 @@ Public Class frmCompactDB
     Dim _SourceDataBase As String
     Dim ini As IniFile = New IniFile
     Dim _sDataBase As String
+    ' The config file's section and key that hold the database path.
+    Private Const cSectionPathFile As String = "Database"
+    Private Const cLabelSourceDirectory As String = "Source"
 
     Public Sub New()
         InitializeComponent()
@@ -20,13 +23,13 @@ Public Class frmCompactDB
             End With
         Else
             With My.Forms.frmStartControl
-                .MdiParent = My.Forms.MainWindowFrm
+                .MdiParent = My.Forms.frmMain
                 .Dock = DockStyle.Fill
                 .Show()
             End With
         End If
         Me.Dispose()
-        MainWindowFrm.SwitchMainCommandTopMenu(Me)
+        frmMain.SwitchMainCommandTopMenu(Me)
     End Sub
 
     ''' <summary>
@@ -58,13 +61,13 @@ Public Class frmCompactDB
                 Me.SourceFileTextBox.Text = DatabaseModule.LabelText
 
                 If Not IO.File.Exists(DatabaseModule.LabelText) Then
-                    Dim result As DialogResult = MessageBox.Show(StrMessInfo(41547), StrMessInfo(41625), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Dim result As DialogResult = MessageBox.Show(PubTranslate.Translate(41547), PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End If
             End If
 
         Catch Exp As Exception
-            Dim result1 As DialogResult = MessageBox.Show(Exp.Message, StrMessInfo(41625), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Dim result1 As DialogResult = MessageBox.Show(Exp.Message, PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
         End Try
 
@@ -82,11 +85,11 @@ Public Class frmCompactDB
         Dim sParts() As String
         Dim i As Integer
         If Me.SourceFileTextBox.Text = "" Then
-            Dim result As DialogResult = MessageBox.Show(StrMessInfo(41422), StrMessInfo(41313), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Dim result As DialogResult = MessageBox.Show(PubTranslate.Translate(41422), PubTranslate.Translate(41313), MessageBoxButtons.OK, MessageBoxIcon.Information)
             BrowseSourceButton.Focus()
         Else
             If StringDateHelpers.CanOpenFile(Me.SourceFileTextBox.Text) Then
-                Dim result1 As DialogResult = MessageBox.Show(StrMessInfo(41925), StrMessInfo(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Dim result1 As DialogResult = MessageBox.Show(PubTranslate.Translate(41925), PubTranslate.Translate(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
                 ' Take the directory of the selected database
                 sParts = Split(Me.SourceFileTextBox.Text, "\", -1, CompareMethod.Binary)
@@ -127,12 +130,12 @@ Public Class frmCompactDB
                 ' Delete the temporary database
                 My.Computer.FileSystem.DeleteFile(_sDataBase & "~$CompactTemp.mdb")
                 Application.DoEvents()
-                Dim result As DialogResult = My.Forms.frmProgress.ShowDialog()
-                Dim result0 As DialogResult = MessageBox.Show(StrMessInfo(41722), StrMessInfo(41313), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Dim result As DialogResult = My.Forms.frmProgressUpdate.ShowDialog()
+                Dim result0 As DialogResult = MessageBox.Show(PubTranslate.Translate(41722), PubTranslate.Translate(41313), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close() ' close this form
 
             Catch Exp As Exception
-                Dim result1 As DialogResult = MessageBox.Show(Exp.Message, StrMessInfo(41625), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Dim result1 As DialogResult = MessageBox.Show(Exp.Message, PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -143,12 +146,12 @@ Public Class frmCompactDB
         Dim dlg As OpenFileDialog = New OpenFileDialog
         dlg.InitialDirectory = StringDateHelpers.NormalizeText(Application.StartupPath)
         dlg.FileName = ""
-        dlg.Title = StrMessInfo(41800)
+        dlg.Title = PubTranslate.Translate(41800)
         Dim diolog As DialogResult = dlg.ShowDialog
         If diolog = DialogResult.Cancel Then
         Else
             If StringDateHelpers.CanOpenFile(dlg.FileName) Then
-                Dim result As DialogResult = MessageBox.Show(StrMessInfo(41925), StrMessInfo(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Dim result As DialogResult = MessageBox.Show(PubTranslate.Translate(41925), PubTranslate.Translate(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
                 ' Set the source database and its directory
                 SourceFileTextBox.Text = dlg.FileName

@@ -51,19 +51,19 @@ Public Class frmDetail
     End Sub
 
     Public Sub SetupFontDetail()
-        DetailText.Font = New System.Drawing.Font(AppSettings.ReadSetting("FontDeTail", "FontName", "Arial"), CSng(AppSettings.ReadSetting("FontDeTail", "FontSize", "10")))
+        DetailText.Font = New System.Drawing.Font(SettingsStore.ReadValue("FontDeTail", "FontName", "Arial"), CSng(SettingsStore.ReadValue("FontDeTail", "FontSize", "10")))
         Dim i, j, k, l As Byte
         i = 0 : j = 0 : k = 0 : l = 0
-        If CBool(AppSettings.ReadSetting("FontDeTail", "FontBold", "False")) Then
+        If CBool(SettingsStore.ReadValue("FontDeTail", "FontBold", "False")) Then
             i = System.Drawing.FontStyle.Bold
         End If
-        If CBool(AppSettings.ReadSetting("FontDeTail", "FontItalic", "False")) Then
+        If CBool(SettingsStore.ReadValue("FontDeTail", "FontItalic", "False")) Then
             j = System.Drawing.FontStyle.Italic
         End If
-        If CBool(AppSettings.ReadSetting("FontDeTail", "FontUnderline", "False")) Then
+        If CBool(SettingsStore.ReadValue("FontDeTail", "FontUnderline", "False")) Then
             k = System.Drawing.FontStyle.Underline
         End If
-        If CBool(AppSettings.ReadSetting("FontDeTail", "FontStrikeout", "False")) Then
+        If CBool(SettingsStore.ReadValue("FontDeTail", "FontStrikeout", "False")) Then
             l = System.Drawing.FontStyle.Strikeout
         End If
         ' Each set flag keeps its FontStyle bit and the bits are combined with Or. Bold (1) with
@@ -79,12 +79,12 @@ Public Class frmDetail
         End If
         ' These writes run after Cancel too. The dialog then still holds the current font, so the
         ' saved settings repeat it.
-        AppSettings.WriteSetting("FontDeTail", "FontName", f.Font.Name)
-        AppSettings.WriteSetting("FontDeTail", "FontStyle", CStr(CInt(f.Font.Style)))
-        AppSettings.WriteSetting("FontDeTail", "FontSize", CStr(f.Font.Size))
-        AppSettings.WriteSetting("FontDeTail", "FontBold", CStr(f.Font.Bold))
-        AppSettings.WriteSetting("FontDeTail", "FontItalic", CStr(DetailText.Font.Italic))
-        AppSettings.WriteSetting("FontDeTail", "FontUnderline", CStr(f.Font.Underline))
-        AppSettings.WriteSetting("FontDeTail", "FontStrikeout", CStr(f.Font.Strikeout))
+        SettingsStore.WriteValue("FontDeTail", "FontName", f.Font.Name)
+        SettingsStore.WriteValue("FontDeTail", "FontStyle", CStr(CInt(f.Font.Style)))
+        SettingsStore.WriteValue("FontDeTail", "FontSize", CStr(f.Font.Size))
+        SettingsStore.WriteValue("FontDeTail", "FontBold", CStr(f.Font.Bold))
+        SettingsStore.WriteValue("FontDeTail", "FontItalic", CStr(DetailText.Font.Italic))
+        SettingsStore.WriteValue("FontDeTail", "FontUnderline", CStr(f.Font.Underline))
+        SettingsStore.WriteValue("FontDeTail", "FontStrikeout", CStr(f.Font.Strikeout))
     End Sub
 End Class

@@ -48,6 +48,21 @@ Partial Public Class frmMain
     Private Sub DisposeForm(ByVal frm As Form)
         frm.Dispose()
     End Sub
+
+    ''' <summary>
+    ''' A tool window that closes hands the ribbon back to its first tab, where the windows are
+    ''' opened.
+    ''' </summary>
+    Friend Sub SwitchMainCommandTopMenu(ByVal closedForm As Form)
+        Me.RibbonControl1.SelectedRibbonTabItem = Me.RibbonTabItem1
+    End Sub
+
+    ''' <summary>
+    ''' An MDI child window that is already open comes to the front.
+    ''' </summary>
+    Friend Sub sub_ClosePop_UP_Form_Ref(ByVal frm As Form)
+        frm.Activate()
+    End Sub
     '
     Private Sub OnUserMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemUserData.Click
 

@@ -10,6 +10,15 @@ Partial Friend NotInheritable Class ReportContext
         Friend Property SavedMessage As Form
         Friend Property MessageForm As Form
         Friend Property ObjDisplayMsg As Form
+
+        ''' <summary>
+        ''' The product window.
+        ''' </summary>
+        Friend ReadOnly Property frmProduct As Global.BelriRia.frmProduct
+            Get
+                Return Global.BelriRia.My.MyProject.Forms.frmProduct
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

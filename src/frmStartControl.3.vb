@@ -183,7 +183,7 @@ Partial Public Class frmStartControl
         ' wins over the main one. A new detail screen is never created from here.
         Dim isOpen As Boolean = ReminderQueue.Run().OfType(Of frmInvoiceDetail)().Any()
         If isOpen Then
-            invoiceDetail = ReportContext.ActiveDocument.frmInvoiceDetail
+            invoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
             Dim detailFocused As Boolean = Holder043.Invoke(invoiceDetail)
             TerminalLock.Invoke(invoiceDetail, CType(ResourceReader.ReadInt32(134436), DockStyle))
             invoiceDetail = InvoiceDetailFormHolder.Form

@@ -6,23 +6,23 @@ Partial Public Class frmStartControl
 
         ' An open detail window takes precedence over the main window. Only when neither is open
         ' is the main window attached to MDI and shown.
-        If (MDI.Children.OfType(Of frmQuotationDetail)().Any()) Then
+        If (frmMain.MdiChildren.OfType(Of frmQuotationDetail)().Any()) Then
             ' The form name used as a value is the VB default instance, so repeated calls reuse
             ' one window rather than creating a new one.
             Dim obj As frmQuotationDetail = frmQuotationDetail
-            MDI.sub_ClosePop_UP_Form_Ref(obj)
+            frmMain.sub_ClosePop_UP_Form_Ref(obj)
             obj.Dock = DockStyle.Fill
             obj = Nothing
-        ElseIf (MDI.Children.OfType(Of frmQuotationMain)().Any()) Then
+        ElseIf (frmMain.MdiChildren.OfType(Of frmQuotationMain)().Any()) Then
             Dim obj As frmQuotationMain = frmQuotationMain
-            MDI.sub_ClosePop_UP_Form_Ref(obj)
+            frmMain.sub_ClosePop_UP_Form_Ref(obj)
             obj.Dock = DockStyle.Fill
             obj = Nothing
         Else
             Dim obj As frmQuotationMain = frmQuotationMain
             ' MdiParent is set before Show so the window opens inside MDI. Dock Fill then makes it
             ' cover the client area.
-            obj.MdiParent = MDI
+            obj.MdiParent = frmMain
             obj.Dock = DockStyle.Fill
             obj.Show()
             ' Clearing the local only drops this reference; the window stays open.
@@ -33,24 +33,24 @@ Partial Public Class frmStartControl
     Private Sub ShowQuotationDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim iResult As DialogResult
         ' ShowDialog blocks until the dialog is closed.
-        iResult = frmQuotationDialog.ShowDialog()
+        iResult = frmQuotationToInvoice.ShowDialog()
     End Sub
 
     Private Sub OpenInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Same precedence as quotations: detail first, then main, otherwise open main.
-        If (MDI.Children.OfType(Of frmInvoiceDetail)().Any()) Then
+        If (frmMain.MdiChildren.OfType(Of frmInvoiceDetail)().Any()) Then
             Dim obj As frmInvoiceDetail = frmInvoiceDetail
-            MDI.sub_ClosePop_UP_Form_Ref(obj)
+            frmMain.sub_ClosePop_UP_Form_Ref(obj)
             obj.Dock = DockStyle.Fill
             obj = Nothing
-        ElseIf (MDI.Children.OfType(Of frmInvoiceMain)().Any()) Then
+        ElseIf (frmMain.MdiChildren.OfType(Of frmInvoiceMain)().Any()) Then
             Dim obj As frmInvoiceMain = frmInvoiceMain
-            MDI.sub_ClosePop_UP_Form_Ref(obj)
+            frmMain.sub_ClosePop_UP_Form_Ref(obj)
             obj.Dock = DockStyle.Fill
             obj = Nothing
         Else
             Dim obj As frmInvoiceMain = frmInvoiceMain
-            obj.MdiParent = MDI
+            obj.MdiParent = frmMain
             obj.Dock = DockStyle.Fill
             obj.Show()
             obj = Nothing
@@ -61,19 +61,19 @@ Partial Public Class frmStartControl
     ''' Same steps and precedence as OpenQuotation.
     ''' </summary>
     Private Sub OpenQuotationTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If (MDI.Children.OfType(Of frmQuotationDetail)().Any()) Then
+        If (frmMain.MdiChildren.OfType(Of frmQuotationDetail)().Any()) Then
             Dim obj As frmQuotationDetail = frmQuotationDetail
-            MDI.sub_ClosePop_UP_Form_Ref(obj)
+            frmMain.sub_ClosePop_UP_Form_Ref(obj)
             obj.Dock = DockStyle.Fill
             obj = Nothing
-        ElseIf (MDI.Children.OfType(Of frmQuotationMain)().Any()) Then
+        ElseIf (frmMain.MdiChildren.OfType(Of frmQuotationMain)().Any()) Then
             Dim obj As frmQuotationMain = frmQuotationMain
-            MDI.sub_ClosePop_UP_Form_Ref(obj)
+            frmMain.sub_ClosePop_UP_Form_Ref(obj)
             obj.Dock = DockStyle.Fill
             obj = Nothing
         Else
             Dim obj As frmQuotationMain = frmQuotationMain
-            obj.MdiParent = MDI
+            obj.MdiParent = frmMain
             obj.Dock = DockStyle.Fill
             obj.Show()
             obj = Nothing
@@ -82,13 +82,27 @@ Partial Public Class frmStartControl
 
     Private Sub ShowInvoiceDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim iResult As DialogResult
-        iResult = frmInvoiceDialog.ShowDialog()
+        iResult = frmCashToInvoice.ShowDialog()
 
     End Sub
 
     Private Sub LayoutItemPanel(ByVal sender As Object, ByVal e As System.EventArgs)
-        resizeForms(Me, frmstartmenu)
-        resizeMainControls(Me, tblStartMain)
+        resizeForms(Me, frmMain)
+        resizeMainControls(Me, TableLayoutPanel1)
+    End Sub
+
+    ''' <summary>
+    ''' The window takes the size of the main window's client area.
+    ''' </summary>
+    Private Sub resizeForms(ByVal window As Form, ByVal mainWindow As Form)
+        window.ClientSize = mainWindow.ClientSize
+    End Sub
+
+    ''' <summary>
+    ''' The window's top table spans the window's width.
+    ''' </summary>
+    Private Sub resizeMainControls(ByVal owner As Form, ByVal table As Control)
+        table.Width = owner.ClientSize.Width
     End Sub
 
 #End Region

@@ -34,4 +34,23 @@ Partial Class frmStartControl
     Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents lblSumCash As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents itemContainer1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents tileSales As DevComponents.DotNetBar.Metro.MetroTileItem
+    Friend WithEvents tilePurchases As DevComponents.DotNetBar.Metro.MetroTileItem
+    Friend WithEvents tileStockManagement As DevComponents.DotNetBar.Metro.MetroTileItem
+    Friend WithEvents tileConfiguration As DevComponents.DotNetBar.Metro.MetroTileItem
+    Friend WithEvents tileReports As DevComponents.DotNetBar.Metro.MetroTileItem
+    Friend WithEvents tileHelp As DevComponents.DotNetBar.Metro.MetroTileItem
+    Friend WithEvents tileAbout As DevComponents.DotNetBar.Metro.MetroTileItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LblCaption As System.Windows.Forms.Label
+    Friend WithEvents Pic As System.Windows.Forms.PictureBox
+    Friend WithEvents LblCaption3 As System.Windows.Forms.Label
+    Friend WithEvents PicClose As System.Windows.Forms.PictureBox
+    Friend WithEvents LblCaption1 As System.Windows.Forms.Label
+    Friend WithEvents PicMaximize As System.Windows.Forms.PictureBox
+    Friend WithEvents lblDailySales As System.Windows.Forms.Label
+    Friend WithEvents lblWeeklySales As System.Windows.Forms.Label
+    Friend WithEvents lblMonthlySales As System.Windows.Forms.Label
 End Class

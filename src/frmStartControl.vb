@@ -6,7 +6,7 @@ Partial Public Class frmStartControl
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me._components = New System.ComponentModel.Container()
+        Me.components = New System.ComponentModel.Container()
         Me.slidePanel1 = New DevComponents.DotNetBar.Controls.SlidePanel()
         Me.itemPanel1 = New DevComponents.DotNetBar.ItemPanel()
         Me.itemContainer1 = New DevComponents.DotNetBar.ItemContainer()
@@ -17,7 +17,7 @@ Partial Public Class frmStartControl
         Me.tileReports = New DevComponents.DotNetBar.Metro.MetroTileItem()
         Me.tileHelp = New DevComponents.DotNetBar.Metro.MetroTileItem()
         Me.tileAbout = New DevComponents.DotNetBar.Metro.MetroTileItem()
-        Me.Timer1 = New System.Windows.Forms.Timer(Me._components)
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.slidePanel2 = New DevComponents.DotNetBar.Controls.SlidePanel()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.PanelEx1 = New DevComponents.DotNetBar.PanelEx()
