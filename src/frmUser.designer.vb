@@ -6,7 +6,6 @@ Partial Class frmUser
         Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmUser))
         Me.gpNewUser = New System.Windows.Forms.GroupBox()
         Me.chkEnable = New System.Windows.Forms.CheckBox()
         Me.lblUserCaption = New System.Windows.Forms.Label()
@@ -40,6 +39,17 @@ Partial Class frmUser
         Me.btnUserSettings = New DevComponents.DotNetBar.ButtonItem()
         Me.btnPrivilegeSettings = New DevComponents.DotNetBar.ButtonItem()
         Me.btnExit = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemAbort = New DevComponents.DotNetBar.ButtonItem()
+        Me.txtPassword = New System.Windows.Forms.TextBox()
+        Me.txtCompleteName = New System.Windows.Forms.TextBox()
+        Me.chkXNew = New System.Windows.Forms.CheckBox()
+        Me.chkCashInOnly = New System.Windows.Forms.CheckBox()
+        Me.rbView = New System.Windows.Forms.RadioButton()
+        Me.txtSearch = New System.Windows.Forms.TextBox()
+        Me.btnRefresh = New System.Windows.Forms.Button()
+        Me.lblRecordCount = New System.Windows.Forms.Label()
+        Me.lblSelect = New System.Windows.Forms.Label()
+        Me.ssRecord = New System.Windows.Forms.StatusStrip()
         Me.gpNewUser.SuspendLayout()
         Me.gpPrivilege.SuspendLayout()
         CType(Me.grdPrivilege, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -59,6 +69,11 @@ Partial Class frmUser
         Me.gpNewUser.Controls.Add(Me.txtNewPassword)
         Me.gpNewUser.Controls.Add(Me.lblConfirmPassword)
         Me.gpNewUser.Controls.Add(Me.lblNewPassword)
+        Me.gpNewUser.Controls.Add(Me.txtPassword)
+        Me.gpNewUser.Controls.Add(Me.txtCompleteName)
+        Me.gpNewUser.Controls.Add(Me.chkXNew)
+        Me.gpNewUser.Controls.Add(Me.chkCashInOnly)
+        Me.gpNewUser.Controls.Add(Me.rbView)
         Me.gpNewUser.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.gpNewUser.Font = New System.Drawing.Font("Segoe UI Semilight", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gpNewUser.Location = New System.Drawing.Point(8, 42)
@@ -159,6 +174,10 @@ Partial Class frmUser
         Me.gpPrivilege.Controls.Add(Me.lblSaveUserA)
         Me.gpPrivilege.Controls.Add(Me.lblEditUserA)
         Me.gpPrivilege.Controls.Add(Me.txtUserId)
+        Me.gpPrivilege.Controls.Add(Me.txtSearch)
+        Me.gpPrivilege.Controls.Add(Me.btnRefresh)
+        Me.gpPrivilege.Controls.Add(Me.lblRecordCount)
+        Me.gpPrivilege.Controls.Add(Me.lblSelect)
         Me.gpPrivilege.Font = New System.Drawing.Font("Segoe UI Semilight", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gpPrivilege.Location = New System.Drawing.Point(8, 301)
         Me.gpPrivilege.Name = "gpPrivilege"
@@ -209,7 +228,6 @@ Partial Class frmUser
         'btnCheckAll
         '
         Me.btnCheckAll.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnCheckAll.Image = CType(resources.GetObject("btnCheckAll.Image"), System.Drawing.Image)
         Me.btnCheckAll.Location = New System.Drawing.Point(2121, 9)
         Me.btnCheckAll.Name = "btnCheckAll"
         Me.btnCheckAll.Size = New System.Drawing.Size(91, 31)
@@ -257,6 +275,71 @@ Partial Class frmUser
         Me.txtUserId.Size = New System.Drawing.Size(0, 29)
         Me.txtUserId.TabIndex = 8
         '
+        'txtPassword
+        '
+        Me.txtPassword.Location = New System.Drawing.Point(180, 24)
+        Me.txtPassword.MaxLength = 50
+        Me.txtPassword.Name = "txtPassword"
+        Me.txtPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.txtPassword.Size = New System.Drawing.Size(126, 26)
+        '
+        'txtCompleteName
+        '
+        Me.txtCompleteName.Location = New System.Drawing.Point(180, 56)
+        Me.txtCompleteName.MaxLength = 50
+        Me.txtCompleteName.Name = "txtCompleteName"
+        Me.txtCompleteName.Size = New System.Drawing.Size(305, 26)
+        '
+        'chkXNew
+        '
+        Me.chkXNew.AutoSize = True
+        Me.chkXNew.Location = New System.Drawing.Point(320, 24)
+        Me.chkXNew.Name = "chkXNew"
+        '
+        'chkCashInOnly
+        '
+        Me.chkCashInOnly.AutoSize = True
+        Me.chkCashInOnly.Location = New System.Drawing.Point(320, 207)
+        Me.chkCashInOnly.Name = "chkCashInOnly"
+        '
+        'rbView
+        '
+        Me.rbView.AutoSize = True
+        Me.rbView.Location = New System.Drawing.Point(20, 207)
+        Me.rbView.Name = "rbView"
+        '
+        'txtSearch
+        '
+        Me.txtSearch.Location = New System.Drawing.Point(300, 9)
+        Me.txtSearch.Name = "txtSearch"
+        Me.txtSearch.Size = New System.Drawing.Size(200, 29)
+        '
+        'btnRefresh
+        '
+        Me.btnRefresh.Location = New System.Drawing.Point(510, 9)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.Size = New System.Drawing.Size(91, 31)
+        '
+        'lblRecordCount
+        '
+        Me.lblRecordCount.AutoSize = True
+        Me.lblRecordCount.Location = New System.Drawing.Point(620, 14)
+        Me.lblRecordCount.Name = "lblRecordCount"
+        '
+        'lblSelect
+        '
+        Me.lblSelect.AutoSize = True
+        Me.lblSelect.Location = New System.Drawing.Point(31, 14)
+        Me.lblSelect.Name = "lblSelect"
+        '
+        'ssRecord
+        '
+        Me.ssRecord.Name = "ssRecord"
+        '
+        'itemAbort
+        '
+        Me.itemAbort.Name = "itemAbort"
+        '
         'ToolStrip
         '
         Me.ToolStrip.BackColor = System.Drawing.Color.WhiteSmoke
@@ -269,7 +352,7 @@ Partial Class frmUser
         Me.ToolStrip.Expanded = True
         Me.ToolStrip.Font = New System.Drawing.Font("Segoe UI Semilight", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ToolStrip.ForeColor = System.Drawing.Color.Black
-        Me.ToolStrip.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnNew, Me.btnSave, Me.btnEnable, Me.btnDisable, Me.btnRemove, Me.btnEdit, Me.btnPrint, Me.btnAddUser, Me.btnSettings, Me.btnExit})
+        Me.ToolStrip.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnNew, Me.btnSave, Me.itemAbort, Me.btnEnable, Me.btnDisable, Me.btnRemove, Me.btnEdit, Me.btnPrint, Me.btnAddUser, Me.btnSettings, Me.btnExit})
         Me.ToolStrip.LicenseKey = "YOUR-DOTNETBAR-LICENSE-KEY"
         Me.ToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip.Name = "ToolStrip"
@@ -292,7 +375,6 @@ Partial Class frmUser
         'btnNew
         '
         Me.btnNew.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnNew.Image = CType(resources.GetObject("btnNew.Image"), System.Drawing.Image)
         Me.btnNew.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnNew.Name = "btnNew"
         Me.btnNew.Text = "New"
@@ -300,7 +382,6 @@ Partial Class frmUser
         'btnSave
         '
         Me.btnSave.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
         Me.btnSave.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Text = "Save User "
@@ -309,7 +390,6 @@ Partial Class frmUser
         '
         Me.btnEnable.BeginGroup = True
         Me.btnEnable.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnEnable.Image = CType(resources.GetObject("btnEnable.Image"), System.Drawing.Image)
         Me.btnEnable.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnEnable.Name = "btnEnable"
         Me.btnEnable.Text = "Enable User"
@@ -317,7 +397,6 @@ Partial Class frmUser
         'btnDisable
         '
         Me.btnDisable.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDisable.Image = CType(resources.GetObject("btnDisable.Image"), System.Drawing.Image)
         Me.btnDisable.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnDisable.Name = "btnDisable"
         Me.btnDisable.Text = "Disable User"
@@ -325,7 +404,6 @@ Partial Class frmUser
         'btnRemove
         '
         Me.btnRemove.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnRemove.Image = CType(resources.GetObject("btnRemove.Image"), System.Drawing.Image)
         Me.btnRemove.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnRemove.Name = "btnRemove"
         Me.btnRemove.Text = "Remove User"
@@ -334,7 +412,6 @@ Partial Class frmUser
         '
         Me.btnEdit.BeginGroup = True
         Me.btnEdit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnEdit.Image = CType(resources.GetObject("btnEdit.Image"), System.Drawing.Image)
         Me.btnEdit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.Text = "Edit User "
@@ -345,7 +422,6 @@ Partial Class frmUser
         Me.btnPrint.BeginGroup = True
         Me.btnPrint.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnPrint.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnPrintPreview, Me.btnPrintDirect})
@@ -355,14 +431,12 @@ Partial Class frmUser
         '
         'btnPrintPreview
         '
-        Me.btnPrintPreview.Image = CType(resources.GetObject("btnPrintPreview.Image"), System.Drawing.Image)
         Me.btnPrintPreview.Name = "btnPrintPreview"
         Me.btnPrintPreview.PopupAnimation = DevComponents.DotNetBar.ePopupAnimation.SystemDefault
         Me.btnPrintPreview.Text = "Print Preview"
         '
         'btnPrintDirect
         '
-        Me.btnPrintDirect.Image = CType(resources.GetObject("btnPrintDirect.Image"), System.Drawing.Image)
         Me.btnPrintDirect.Name = "btnPrintDirect"
         Me.btnPrintDirect.Text = "Quick Print"
         '
@@ -370,7 +444,6 @@ Partial Class frmUser
         '
         Me.btnAddUser.BeginGroup = True
         Me.btnAddUser.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAddUser.Image = CType(resources.GetObject("btnAddUser.Image"), System.Drawing.Image)
         Me.btnAddUser.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnAddUser.Name = "btnAddUser"
         Me.btnAddUser.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnAddUserItem})
@@ -380,7 +453,6 @@ Partial Class frmUser
         '
         'btnAddUserItem
         '
-        Me.btnAddUserItem.Image = CType(resources.GetObject("btnAddUserItem.Image"), System.Drawing.Image)
         Me.btnAddUserItem.Name = "btnAddUserItem"
         Me.btnAddUserItem.Text = "Add User Account"
         '
@@ -388,7 +460,6 @@ Partial Class frmUser
         '
         Me.btnSettings.BeginGroup = True
         Me.btnSettings.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSettings.Image = CType(resources.GetObject("btnSettings.Image"), System.Drawing.Image)
         Me.btnSettings.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnSettings.Name = "btnSettings"
         Me.btnSettings.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnUserSettings, Me.btnPrivilegeSettings})
@@ -399,14 +470,12 @@ Partial Class frmUser
         'btnUserSettings
         '
         Me.btnUserSettings.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnUserSettings.Image = CType(resources.GetObject("btnUserSettings.Image"), System.Drawing.Image)
         Me.btnUserSettings.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnUserSettings.Name = "btnUserSettings"
         Me.btnUserSettings.Text = "User Settings"
         '
         'btnPrivilegeSettings
         '
-        Me.btnPrivilegeSettings.Image = CType(resources.GetObject("btnPrivilegeSettings.Image"), System.Drawing.Image)
         Me.btnPrivilegeSettings.Name = "btnPrivilegeSettings"
         Me.btnPrivilegeSettings.Text = "Privilege Settings"
         '
@@ -414,7 +483,6 @@ Partial Class frmUser
         '
         Me.btnExit.BeginGroup = True
         Me.btnExit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnExit.Image = CType(resources.GetObject("btnExit.Image"), System.Drawing.Image)
         Me.btnExit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.btnExit.Name = "btnExit"
         Me.btnExit.Text = "Exit"
@@ -428,10 +496,10 @@ Partial Class frmUser
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(892, 667)
         Me.Controls.Add(Me.ToolStrip)
+        Me.Controls.Add(Me.ssRecord)
         Me.Controls.Add(Me.gpPrivilege)
         Me.Controls.Add(Me.gpNewUser)
         Me.Font = New System.Drawing.Font("Segoe UI Semilight", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "frmUser"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -445,4 +513,41 @@ Partial Class frmUser
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents gpNewUser As System.Windows.Forms.GroupBox
+    Friend WithEvents chkEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents lblUserCaption As System.Windows.Forms.Label
+    Friend WithEvents lblUserName As System.Windows.Forms.Label
+    Friend WithEvents txtUserName As System.Windows.Forms.TextBox
+    Friend WithEvents txtConfirmPassword As System.Windows.Forms.TextBox
+    Friend WithEvents txtNewPassword As System.Windows.Forms.TextBox
+    Friend WithEvents lblConfirmPassword As System.Windows.Forms.Label
+    Friend WithEvents lblNewPassword As System.Windows.Forms.Label
+    Friend WithEvents gpPrivilege As System.Windows.Forms.GroupBox
+    Friend WithEvents grdPrivilege As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents btnCheckAll As System.Windows.Forms.Button
+    Friend WithEvents lblSaveUserAdesc As System.Windows.Forms.Label
+    Friend WithEvents lblSaveUserA As System.Windows.Forms.Label
+    Friend WithEvents lblEditUserA As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip As DevComponents.DotNetBar.Metro.MetroToolbar
+    Friend WithEvents lblTitle As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnNew As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSave As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnEnable As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDisable As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnRemove As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnEdit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrintPreview As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrintDirect As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAddUser As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAddUserItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSettings As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnUserSettings As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrivilegeSettings As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnExit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents chkXNew As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCashInOnly As System.Windows.Forms.CheckBox
+    Friend WithEvents rbView As System.Windows.Forms.RadioButton
+    Friend WithEvents lblSelect As System.Windows.Forms.Label
+    Friend WithEvents ssRecord As System.Windows.Forms.StatusStrip
 End Class

@@ -55,5 +55,40 @@ Namespace My.Resources
                 Return ResourceManager.GetString("msg_FileExported", resourceCulture)
             End Get
         End Property
+        '''<summary>
+        '''  Looks up a localized string similar to Please enter the login name.
+        '''</summary>
+        Friend ReadOnly Property LoginUninitialized() As String
+            Get
+                Return ResourceManager.GetString("LoginUninitialized", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Login
+        '''</summary>
+        Friend ReadOnly Property LoginUninitialize() As String
+            Get
+                Return ResourceManager.GetString("LoginUninitialize", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to The name is not valid.
+        '''</summary>
+        Friend ReadOnly Property GeneralLastnameNotValid() As String
+            Get
+                Return ResourceManager.GetString("GeneralLastnameNotValid", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Please enter the password.
+        '''</summary>
+        Friend ReadOnly Property LoginPasswordNotValid() As String
+            Get
+                Return ResourceManager.GetString("LoginPasswordNotValid", resourceCulture)
+            End Get
+        End Property
     End Module
 End Namespace

@@ -1,0 +1,45 @@
+''' <summary>
+''' The program-wide names that the user window reads: the signed-in user's rights, the account
+''' mode, the message box title, and the grid helpers it uses.
+''' </summary>
+Module modSecurity
+    ''' <summary>
+    ''' The action name under which a window's rights allow viewing and printing its list.
+    ''' </summary>
+    Friend Const VIEW_METHOD As String = "View"
+    ''' <summary>
+    ''' The font character set (GDI) for Arabic text.
+    ''' </summary>
+    Friend Const ARABIC_CHARSET As Integer = 178
+    ''' <summary>
+    ''' True when the program keeps only a cash account; it keeps the others here.
+    ''' </summary>
+    Friend USING_ONLY_CASH_ACCOUNT As Boolean = False
+    ''' <summary>
+    ''' The caption of the program's message boxes.
+    ''' </summary>
+    Friend gMsgTitle As String = My.Application.Info.Title
+
+    ''' <summary>
+    ''' True when the signed-in user may run the action on the named window. The rights table is
+    ''' not part of this source, so every action is allowed (as modMain.UserRights takes nothing
+    ''' away).
+    ''' </summary>
+    Friend Function SecurityActionAllowed(ByVal formName As String, ByVal action As String) As Boolean
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The grid's current row, or Nothing when it has none.
+    ''' </summary>
+    Friend Function GetCurrentRow(ByVal grid As DataGridView) As DataGridViewRow
+        Return grid.CurrentRow
+    End Function
+
+    ''' <summary>
+    ''' The value of the named column in the row.
+    ''' </summary>
+    Friend Function GU(ByVal columnName As String, ByVal row As DataGridViewRow) As Object
+        Return row.Cells(columnName).Value
+    End Function
+End Module
