@@ -16,9 +16,9 @@ Partial Public Class frmSupplier
 
     ''' <summary>
     ''' Each key runs its action only while the matching toolbar button is enabled. Enter also needs
-    ''' btnSelect visible, which the non-English layout turns off.
+    ''' ItemSelect visible, which the non-English layout turns off.
     ''' </summary>
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.PageDown
                 If Me.btnNext.Enabled = True Then Call Me.OnSaveClick(sender, e)
@@ -30,30 +30,30 @@ Partial Public Class frmSupplier
                 ' Marked handled so F5 is not passed on to the focused control before the screen
                 ' reloads.
                 e.Handled = True
-                Me.OnFormLoad(sender, e)
+                Me.OnFormInitialize(sender, e)
             Case Keys.End
                 If Me.btnLast.Enabled = True Then Me.SaveButtonClick(sender, e)
             Case Keys.Enter
-                If Me.btnSelect.Visible And Me.btnSelect.Enabled Then Me.SelectFocusedRow(sender, e)
+                If Me.ItemSelect.Visible And Me.ItemSelect.Enabled Then Me.SelectFocusedRow(sender, e)
             Case Keys.Escape
-                If Me.btnClose.Enabled = True Then Me.Close()
+                If Me.ItemClose.Enabled = True Then Me.Close()
         End Select
     End Sub
 
-    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         resetAllMemoryVariable()
         Call initFormComplete(Me)
     End Sub
 
-    Private Sub OnFormLoad3(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad3(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Size 14 is in pixels, not points. DevExpress appearances share this default font, so it
         ' applies beyond this form.
         DevExpress.Utils.AppearanceObject.DefaultFont = New System.Drawing.Font(FONT_NAME_MAIN, 14, FontStyle.Regular, GraphicsUnit.Pixel, CType(0, Byte))
 
         If isEngLish = True Then
-            Me.btnSelect.Visible = True
-            Me.btnPrint.Visible = True
-            Me.btnExport.Visible = True
+            Me.ItemSelect.Visible = True
+            Me.ItemPrint.Visible = True
+            Me.itemExport.Visible = True
             Me.MaximizeBox = True
             Me.MinimizeBox = True
         Else
@@ -61,16 +61,16 @@ Partial Public Class frmSupplier
             ' way to close.
             Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
             Me.Dock = DockStyle.Fill
-            Me.btnPrint.Visible = False
-            Me.btnExport.Visible = False
-            Me.btnSelect.Visible = False
+            Me.ItemPrint.Visible = False
+            Me.itemExport.Visible = False
+            Me.ItemSelect.Visible = False
             Me.MinimizeBox = False
             Me.MaximizeBox = False
             Me.ControlBox = False
         End If
 
         ' The screen opens with no supplier loaded and its inputs disabled.
-        txtSupID.Text = ""
+        txtSupplierID.Text = ""
         Call SetControlsEnabled(False)
         Me.dtpDate.Value = GetToDay()
     End Sub

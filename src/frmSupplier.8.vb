@@ -11,10 +11,10 @@ Partial Public Class frmSupplier
     Private _comboData As clsComboBoxData
 
     ''' <summary>
-    ''' Runs for each character typed. The key compared below moves focus to txtPhone; any other key
+    ''' Runs for each character typed. The key compared below moves focus to txtTelephone; any other key
     ''' is passed to StringDateHelpers.IsWeekendDay, and a True result rejects the character.
     ''' </summary>
-    Private Sub ValidateSupplierKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateSupplierKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPostCode.KeyPress
         If IsManualZipCodeEntry Then
             e.Handled = ResourceReader.ReadInt32(141844) <> 0
         Else
@@ -23,22 +23,22 @@ Partial Public Class frmSupplier
 
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141852) Then
             e.Handled = ResourceReader.ReadInt32(141856) <> 0
-            txtPhone.Focus()
+            txtTelephone.Focus()
         Else
             e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
         End If
     End Sub
 
-    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles txtCusDiscount.KeyDown
         If e.KeyCode = ResourceReader.ReadInt32(141860) Then
             ' The save runs first, and the key is marked handled only after SaveSupplierClicked
             ' returns.
-            Me.SaveSupplierClicked(sender, e)
+            Me.SaveButtonClick(sender, e)
             e.Handled = ResourceReader.ReadInt32(141864) <> 0
         End If
     End Sub
 
-    Private Sub OnSupplierDialogClosed(sender As Object, e As EventArgs)
+    Private Sub OnSupplierDialogClosed(sender As Object, e As EventArgs) Handles btnProvince.Click
         DatabaseModule.Caption = StringTable2.GetString(62543)
         ' ShowDialog blocks, so the state list is reloaded only after frmState has closed.
         Dim result As DialogResult = My.Forms.frmState.ShowDialog()
@@ -49,18 +49,18 @@ Partial Public Class frmSupplier
             ' In this branch the old text is cleared before the list is reloaded, so stale text
             ' cannot stay in the box. The entry built from _pendingKey is then selected.
             If If(_isEditing, 1, 0) = ResourceReader.ReadInt32(141868) Then
-                cmbState.Text = String.Empty
-                clsMasters.SelectComboBoxData(_comboData, cmbState, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
+                cmbProvince.Text = String.Empty
+                clsMasters.SelectComboBoxData(_comboData, cmbProvince, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
                 ' The Long key is appended to the prefix as text.
                 stateName = StringTable2.GetString(277412) & _pendingKey
-                clsMasters.SelectComboBoxValue(_comboData, cmbState, stateName, StringTable2.GetString(53512))
+                clsMasters.SelectComboBoxValue(_comboData, cmbProvince, stateName, StringTable2.GetString(53512))
             Else
-                clsMasters.SelectComboBoxData(_comboData, cmbState, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
+                clsMasters.SelectComboBoxData(_comboData, cmbProvince, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
             End If
         End If
     End Sub
 
-    Private Sub HandleKeyDownToNext(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDownToNext(sender As Object, e As KeyEventArgs) Handles txtSupplierID.KeyDown
         If e.KeyCode = ResourceReader.ReadInt32(141872) Then
             ' Suppressing the key press stops this key from also reaching the KeyPress handlers
             ' after focus moves on.
@@ -72,7 +72,7 @@ Partial Public Class frmSupplier
     ''' <summary>
     ''' The same pattern as the phone handler, but the matching key moves focus to txtMobile.
     ''' </summary>
-    Private Sub ValidateFirstFieldKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateFirstFieldKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTelephone.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141880) Then
             e.Handled = ResourceReader.ReadInt32(141884) <> 0
             txtMobile.Focus()
@@ -81,16 +81,16 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub ValidateSecondFieldKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateSecondFieldKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMobile.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141888) Then
             e.Handled = ResourceReader.ReadInt32(141892) <> 0
-            txtFax.Focus()
+            txtFacsimile.Focus()
         Else
             e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
         End If
     End Sub
 
-    Private Sub ValidateThirdFieldKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateThirdFieldKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFacsimile.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141896) Then
             e.Handled = ResourceReader.ReadInt32(141900) <> 0
             txtEmail.Focus()
@@ -99,7 +99,7 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub MoveFocusOnKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub MoveFocusOnKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSupplierName.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141904) Then
             e.Handled = ResourceReader.ReadInt32(141908) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -108,7 +108,7 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub MoveFocusOnKeyPressAlt(sender As Object, e As KeyPressEventArgs)
+    Private Sub MoveFocusOnKeyPressAlt(sender As Object, e As KeyPressEventArgs) Handles txtCusDiscount.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141912) Then
             e.Handled = ResourceReader.ReadInt32(141916) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -119,7 +119,7 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub MoveFocusOnEnterKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub MoveFocusOnEnterKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtContactPerson.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141920) Then
             e.Handled = ResourceReader.ReadInt32(141924) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -128,7 +128,7 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub MoveFocusOnTabKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub MoveFocusOnTabKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAddress.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141928) Then
             e.Handled = ResourceReader.ReadInt32(141932) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -137,7 +137,7 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub MoveFocusOnSpaceKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub MoveFocusOnSpaceKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAmphur.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141936) Then
             e.Handled = ResourceReader.ReadInt32(141940) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -146,20 +146,20 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub OnNoOpClick(sender As Object, e As EventArgs)
+    Private Sub OnNoOpClick(sender As Object, e As EventArgs) Handles itemDisplay.Click
     End Sub
 
-    Private Sub OnFormInitialize(sender As Object, e As EventArgs)
-        GridControl1.DataSource = LoadSuppliers(ResourceReader.ReadInt32(141944) <> 0, ResourceReader.ReadInt32(141948))
+    Private Sub OnFormInitialize(sender As Object, e As EventArgs) Handles Me.Load
+        dgvData.DataSource = LoadSuppliers(ResourceReader.ReadInt32(141944) <> 0, ResourceReader.ReadInt32(141948))
         InitializeGridColumns()
         mdlGeneral.InitializeControls(Me)
     End Sub
 
-    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs)
+    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs) Handles btnItemGroupSale.Click
         ' The columns are set up before the data is bound here. OnFormInitialize does it the other
         ' way round.
-        InitializeGridColumns2()
-        GridControl1.DataSource = LoadSupplierTable(ResourceReader.ReadInt32(141952) <> 0, ResourceReader.ReadInt32(141956))
+        InitializeGridColumns()
+        dgvData.DataSource = LoadSuppliers(ResourceReader.ReadInt32(141952) <> 0, ResourceReader.ReadInt32(141956))
         ' The fit runs after binding so column widths match the loaded rows.
         GridView1.BestFitColumns()
         GridView1.OptionsView.ShowFooter = ResourceReader.ReadInt32(141960) <> 0
@@ -182,8 +182,8 @@ Partial Public Class frmSupplier
         countColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
         Dim countGroupItem As GridGroupSummaryItem = GridView1.GroupSummary.Add(CType(ResourceReader.ReadInt32(141984), SummaryItemType), StringTable2.GetString(232355))
 
-        btnPrint.Visible = ResourceReader.ReadInt32(141988) <> 0
-        btnExport.Visible = ResourceReader.ReadInt32(141992) <> 0
+        ItemPrint.Visible = ResourceReader.ReadInt32(141988) <> 0
+        itemExport.Visible = ResourceReader.ReadInt32(141992) <> 0
     End Sub
 
 End Class

@@ -4,7 +4,7 @@ Partial Public Class frmUser
     Private Sub OnUserEdited(sender As Object, e As System.EventArgs) Handles btnEdit.Click
         If GetCurrentRow(grdPrivilege) Is Nothing Then Exit Sub
         ' Editing your own record is refused before any control changes.
-        If GU("userid", GetCurrentRow(grdPrivilege)) = RecordStore.Flags.UserId Then
+        If GU("userid", GetCurrentRow(grdPrivilege)) = Support.RecordStore.Flags.UserId Then
             MessageBox.Show("You cannot edit your own detail!", gMsgTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If

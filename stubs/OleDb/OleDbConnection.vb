@@ -27,6 +27,22 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
+        ''' <summary>
+        ''' The Provider named in the connection string, or "" when it names none.
+        ''' </summary>
+        Public ReadOnly Property Provider As String
+            Get
+                Dim builder As New Common.DbConnectionStringBuilder()
+                Dim value As Object = Nothing
+                Try
+                    builder.ConnectionString = _connectionString
+                Catch ex As ArgumentException
+                    Return ""
+                End Try
+                Return If(builder.TryGetValue("Provider", value), CStr(value), "")
+            End Get
+        End Property
+
         Public ReadOnly Property State As ConnectionState
             Get
                 If Inner Is Nothing Then Return ConnectionState.Closed

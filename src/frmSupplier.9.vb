@@ -1,0 +1,76 @@
+Imports System.Data.OleDb
+Imports Support
+
+Partial Public Class frmSupplier
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    ''' <summary>
+    ''' btnNext's action (PageDown): the next supplier in the list.
+    ''' </summary>
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnNext.Click
+        GridView1.MoveNext()
+    End Sub
+
+    ''' <summary>
+    ''' btnPrevious's action (PageUp): the previous supplier in the list.
+    ''' </summary>
+    Private Sub OnEditClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrevious.Click
+        GridView1.MovePrev()
+    End Sub
+
+    ''' <summary>
+    ''' btnFirst's action (Home): the first supplier in the list.
+    ''' </summary>
+    Private Sub SaveSupplier(ByVal sender As Object, ByVal e As EventArgs) Handles btnFirst.Click
+        GridView1.MoveFirst()
+    End Sub
+
+    ''' <summary>
+    ''' Picks the focused supplier for the window that opened this one as a lookup: its identifier
+    ''' goes to DatabaseModule.UserName and the window closes.
+    ''' </summary>
+    Private Sub SelectFocusedRow(ByVal sender As Object, ByVal e As EventArgs) Handles ItemSelect.Click
+        Dim row As DataRow = GridView1.GetFocusedDataRow()
+        If row Is Nothing Then Exit Sub
+        DatabaseModule.UserName = row(0).ToString()
+        Me.DialogResult = DialogResult.OK
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the supplier in the boxes: a new row, or the row of its identifier while editing. The
+    ''' list is then reloaded and the boxes locked.
+    ''' </summary>
+    Private Sub SaveSupplier()
+        Dim columns() As ColumnStruct = SupplierTableColumnStruct
+        Dim values() As Object = {txtSupplierID.Text.Trim(), txtSupplierName.Text.Trim(), txtAddress.Text, txtAmphur.Text, cmbProvince.Text, txtTelephone.Text, txtFacsimile.Text, txtContactPerson.Text, txtMobile.Text, txtEmail.Text}
+        Dim names As New List(Of String)
+        For i As Integer = SupIDCol To SupEmailCol
+            names.Add(columns(i).ColumnName)
+        Next
+        Dim sql As String
+        If _isEditing Then
+            sql = "UPDATE " & SupplierTable & " SET " & String.Join(" = ?, ", names.GetRange(1, names.Count - 1)) & " = ? WHERE " & names(0) & " = ?"
+            values = values.Skip(1).Concat({values(0)}).ToArray()
+        Else
+            sql = "INSERT INTO " & SupplierTable & " (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n) "?")) & ")"
+        End If
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        Using command As New OleDbCommand(sql, DatabaseModule.Connection)
+            For Each value As Object In values
+                command.Parameters.AddWithValue("?", value)
+            Next
+            command.ExecuteNonQuery()
+        End Using
+        dgvData.DataSource = LoadSuppliers()
+        SetControlsEnabled(False)
+    End Sub
+
+    ''' <summary>
+    ''' Unlocks or locks the supplier's boxes and its save button.
+    ''' </summary>
+    Private Sub SetControlsEnabled(ByVal enabled As Boolean)
+        GroupBox1.Enabled = enabled
+        ItemSave.Enabled = enabled
+    End Sub
+End Class
