@@ -5,7 +5,7 @@ Imports Support
 Partial Public Class frmEmployee
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub HandleEmployeeLoad(sender As Object, e As EventArgs)
+    Private Sub HandleEmployeeLoad(sender As Object, e As EventArgs) Handles Me.Load
         FuelHolder.Invoke(LocaleHolder.Invoke(StringTable2.GetString(538), ResourceReader.ReadSingle(41588), CType(ResourceReader.ReadInt32(41592), FontStyle), CType(ResourceReader.ReadInt32(41596), GraphicsUnit), CByte(ResourceReader.ReadInt32(41600))))
         If AppFlags.WorkspaceMode Then
             Holder069.Apply(Me.SearchPanel, ResourceReader.ReadInt32(41604) <> 0)
@@ -19,11 +19,11 @@ Partial Public Class frmEmployee
             VesperHolder.Apply(Me, ResourceReader.ReadInt32(41632) <> 0)
             DrinkHolder.Apply(Me, ResourceReader.ReadInt32(41636) <> 0)
         End If
-        ModuleHolder.Apply(Me.lblActive, "")
+        ModuleHolder.Apply(Me.lblCount, "")
         Me.SetControlsEnabled(ResourceReader.ReadInt32(41640) <> 0)
         DiscountRule.Apply(Me.pnlHeader, YearEndHolder.Invoke())
     End Sub
-    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         SlotHolder062.Apply(Me) : XericHolder.Invoke(Me)
     End Sub
     Private Sub RefreshEmployeeList(Optional ByVal bysearch As Boolean = False, Optional ByVal FilterValue As Long = 0)
@@ -40,19 +40,19 @@ Partial Public Class frmEmployee
                 ParamValue = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(41648))
                 ParamValue(ResourceReader.ReadInt32(41652)) = DatabaseModule.SqlText
                 ParamValue(ResourceReader.ReadInt32(41656)) = StringTable2.GetString(76885)
-                ParamValue(ResourceReader.ReadInt32(41660)) = Holder045.Apply(Me.ucCl1)
+                ParamValue(ResourceReader.ReadInt32(41660)) = Holder045.Apply(Me.txtCriteria1)
                 ParamValue(ResourceReader.ReadInt32(41664)) = StringTable2.GetString(76946)
-                ParamValue(ResourceReader.ReadInt32(41668)) = Holder045.Apply(Me.ucCl1)
+                ParamValue(ResourceReader.ReadInt32(41668)) = Holder045.Apply(Me.txtCriteria1)
                 ParamValue(ResourceReader.ReadInt32(41672)) = StringTable2.GetString(77007)
-                ParamValue(ResourceReader.ReadInt32(41676)) = Holder045.Apply(Me.ucCl1)
+                ParamValue(ResourceReader.ReadInt32(41676)) = Holder045.Apply(Me.txtCriteria1)
                 ParamValue(ResourceReader.ReadInt32(41680)) = StringTable2.GetString(77068)
-                ParamValue(ResourceReader.ReadInt32(41684)) = Holder045.Apply(Me.ucCl1)
+                ParamValue(ResourceReader.ReadInt32(41684)) = Holder045.Apply(Me.txtCriteria1)
                 ParamValue(ResourceReader.ReadInt32(41688)) = StringTable2.GetString(77133)
-                ParamValue(ResourceReader.ReadInt32(41692)) = Holder045.Apply(Me.ucCl1)
+                ParamValue(ResourceReader.ReadInt32(41692)) = Holder045.Apply(Me.txtCriteria1)
                 ParamValue(ResourceReader.ReadInt32(41696)) = StringTable2.GetString(77182)
-                ParamValue(ResourceReader.ReadInt32(41700)) = Holder045.Apply(Me.ucCl1)
+                ParamValue(ResourceReader.ReadInt32(41700)) = Holder045.Apply(Me.txtCriteria1)
                 ParamValue(ResourceReader.ReadInt32(41704)) = StringTable2.GetString(69425)
-                ParamValue(ResourceReader.ReadInt32(41708)) = Holder045.Apply(Me.ucCl1)
+                ParamValue(ResourceReader.ReadInt32(41708)) = Holder045.Apply(Me.txtCriteria1)
                 ParamValue(ResourceReader.ReadInt32(41712)) = StringTable2.GetString(77229)
                 DatabaseModule.SqlText = SharedHolder031.Invoke(ParamValue)
             Else
@@ -68,13 +68,13 @@ Partial Public Class frmEmployee
             Reader = ProtectedSelfHolder095.Apply(DatabaseModule.Command)
             Dta = SelfHolder137.Invoke()
             PasswordPolicy.Apply(Dta, Reader)
-            GridBinder.Apply(Me.gridEmployees, Dta)
-            Dim CountLabel As Label = Me.lblActive
+            GridBinder.Apply(Me.gridEmployee, Dta)
+            Dim CountLabel As Label = Me.lblCount
             Dim CountPrefix As String = StringTable2.GetString(29531)
             RowCount = DiscountRules.Apply(CommentHolder.Apply(Dta))
             ModuleHolder.Apply(CountLabel, InstanceHolder095.Invoke(CountPrefix, SelfHolder062.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             InstanceHolder062.Apply(Dta)
-            GridView1 = Me.EmployeeView
+            GridView1 = Me.viewEmployee
             ProtectedSelfHolder090.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41720)), StringTable2.GetString(11660))
             ReceiptPrinter2.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41724)), ResourceReader.ReadInt32(41728) <> 0)
             ProtectedSelfHolder090.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41732)), StringTable2.GetString(43537))
@@ -88,6 +88,6 @@ Partial Public Class frmEmployee
         Catch ex As Exception
             Dim AnswerData As System.Windows.Forms.DialogResult = CashDrawerLog.Invoke(ConsignmentHolder.Apply(ex))
         End Try
-        Holder114.Apply(Me.ucCl1)
+        Holder114.Apply(Me.txtCriteria1)
     End Sub
 End Class

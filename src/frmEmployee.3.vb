@@ -13,7 +13,7 @@ Partial Public Class frmEmployee
         Dim count As Long
         If IsSearch Then
             If id_Employee = 1 Then
-                Dim searchText As String = Replace(txtSearch.Text, "'", "''")
+                Dim searchText As String = Replace(txtCriteria1.Text, "'", "''")
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(76885) & searchText & StringTable2.GetString(76946) & searchText & StringTable2.GetString(77007) & searchText & StringTable2.GetString(77068) & searchText & StringTable2.GetString(77133) & searchText & StringTable2.GetString(77182) & searchText & StringTable2.GetString(69425) & searchText & StringTable2.GetString(77229)
             Else
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(77322) & CStr(id_Employee) & StringTable2.GetString(77371)
@@ -29,7 +29,7 @@ Partial Public Class frmEmployee
         _employeeTable.Columns.Add(StringTable2.GetString(77595), GetType(String))
         _employeeTable.Columns.Add(StringTable2.GetString(77608), GetType(String))
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
         count = 0
         While DatabaseModule.Reader.Read()
@@ -40,8 +40,8 @@ Partial Public Class frmEmployee
         End While
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
-        txtSearch.Text = ""
-        txtSearch.Focus()
+        txtCriteria1.Text = ""
+        txtCriteria1.Focus()
         lblCount.Text = StringTable2.GetString(29531) & CStr(count) & StringTable2.GetString(29550)
         Return _employeeTable
     End Function

@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class frmEmployee
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub AmountKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub AmountKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSalary.KeyPress
         ' Only a key matching the read value has its flag set from a read number and sends the
         ' shared string-table entry. Every other character gets its flag from IsWeekendDay on that
         ' same converted key.
@@ -15,7 +15,7 @@ Partial Public Class frmEmployee
         End If
     End Sub
 
-    Private Sub CodeKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub CodeKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeNumber.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42936) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(42940) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -24,7 +24,7 @@ Partial Public Class frmEmployee
         End If
     End Sub
 
-    Private Sub NameKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub NameKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeLastName.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42944) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(42948) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -33,10 +33,10 @@ Partial Public Class frmEmployee
         End If
     End Sub
 
-    Private Sub OnSpacerEvent(sender As Object, e As EventArgs)
+    Private Sub OnSpacerEvent(sender As Object, e As EventArgs) Handles Me.Activated
     End Sub
 
-    Private Sub OnAmountKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnAmountKeyDown(sender As Object, e As KeyEventArgs) Handles txtSalary.KeyDown
         ' The key data is converted with CInt before the comparison. Only a matching key changes
         ' e.
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42952) Then
@@ -45,38 +45,38 @@ Partial Public Class frmEmployee
         End If
     End Sub
 
-    Private Sub OnCodeKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnCodeKeyDown(sender As Object, e As KeyEventArgs) Handles txtEmployeeNumber.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42960) Then
             SwiftHolder.Invoke(e, ResourceReader.ReadInt32(42964) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnBlankEvent(sender As Object, e As EventArgs)
+    Private Sub OnBlankEvent(sender As Object, e As EventArgs) Handles Me.Deactivate
     End Sub
 
-    Private Sub OnNameKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnNameKeyDown(sender As Object, e As KeyEventArgs) Handles txtEmployeeLastName.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42968) Then
             SwiftHolder.Invoke(e, ResourceReader.ReadInt32(42972) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnBlankKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub OnBlankKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeEmail.KeyPress
     End Sub
 
-    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs)
+    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs) Handles gridEmployee.DoubleClick, btnExport.Click
         ' When the grid-view check matches the read value, nothing happens and the window stays
         ' open. Otherwise a value from the focused row is stored before closing, so code that
         ' reads DatabaseModule.UserName after the window shuts sees the chosen employee.
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(gridEmployee))) = ResourceReader.ReadInt32(42976) Then
         Else
-            DatabaseModule.UserName = SharedHolder062.Execute(Holder067.Invoke(gvEmployee, ProtectedSelfHolder115.Invoke(gvEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
+            DatabaseModule.UserName = SharedHolder062.Execute(Holder067.Invoke(viewEmployee, ProtectedSelfHolder115.Invoke(viewEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
             FormCloser.Invoke(Me)
         End If
     End Sub
 
-    Private Sub OnSaveClick(sender As Object, e As EventArgs)
+    Private Sub OnSaveClick(sender As Object, e As EventArgs) Handles Me.Load
         ' This call runs before the initialization check, so it runs even when the grid is not
         ' loaded.
         Dim mResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
@@ -84,19 +84,19 @@ Partial Public Class frmEmployee
         Else
             ' Binding comes first, then columns, refresh and group settings. The summaries below
             ' rely on columns that already exist.
-            GridBinder.Invoke(grdEmployee, BuildEmployeeTable(CByte(ResourceReader.ReadInt32(42988)), AppFlags.CurrentMode))
+            GridBinder.Invoke(gridEmployee, LoadEmployeeTable(CByte(ResourceReader.ReadInt32(42988)), AppFlags.CurrentMode))
             ConfigureGridColumns2()
             ProtectedSelfHolder094.Invoke(Me)
-            GridRefresher.Invoke(gvEmployee)
-            CostCenters.Invoke(QuantityRounder.Invoke(gvEmployee))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gvEmployee), CType(ResourceReader.ReadInt32(42992), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
+            GridRefresher.Invoke(viewEmployee)
+            CostCenters.Invoke(QuantityRounder.Invoke(viewEmployee))
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(viewEmployee), CType(ResourceReader.ReadInt32(42992), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             ' This summary sets only a field name and a summary type, with no display format and
             ' no column to show under.
             Dim mGrpSummaryComm As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Execute()
             Holder084.Invoke(mGrpSummaryComm, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(mGrpSummaryComm, CType(ResourceReader.ReadInt32(42996), DevExpress.Data.SummaryItemType))
-            Dim mCount0 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummaryComm)
+            Dim mCount0 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(viewEmployee), mGrpSummaryComm)
 
             Dim mGrpSummary As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Execute()
             Holder084.Invoke(mGrpSummary, StringTable2.GetString(27584))
@@ -104,8 +104,8 @@ Partial Public Class frmEmployee
             ScheduleHolder.Invoke(mGrpSummary, StringTable2.GetString(31930))
             ' The column is looked up by the same string-table entry that names the summary's
             ' field.
-            QuarryHolder.Invoke(mGrpSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvEmployee), StringTable2.GetString(27584)))
-            Dim mCount As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummary)
+            QuarryHolder.Invoke(mGrpSummary, CypressHolder.Invoke(UnitHolder.Invoke(viewEmployee), StringTable2.GetString(27584)))
+            Dim mCount As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(viewEmployee), mGrpSummary)
         End If
     End Sub
 

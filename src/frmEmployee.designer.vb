@@ -6,7 +6,6 @@ Partial Class frmEmployee
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmEmployee))
         Me.gpEmployee = New System.Windows.Forms.GroupBox()
         Me.btnCancel = New System.Windows.Forms.Button()
         Me.btnSave = New System.Windows.Forms.Button()
@@ -56,6 +55,15 @@ Partial Class frmEmployee
         CType(Me.gridEmployee, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.viewEmployee, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MetroToolbar.SuspendLayout()
+        Me.txtEmployeeNumber = New System.Windows.Forms.TextBox()
+        Me.chkAutoNumber = New System.Windows.Forms.CheckBox()
+        Me.cboDepartment = New System.Windows.Forms.ComboBox()
+        Me.txtMobile = New System.Windows.Forms.TextBox()
+        Me.txtSalary = New System.Windows.Forms.TextBox()
+        Me.lblCount = New System.Windows.Forms.Label()
+        Me.SearchPanel = New System.Windows.Forms.Panel()
+        Me.pnlHeader = New System.Windows.Forms.Panel()
+        Me.pnlCommands = New System.Windows.Forms.Panel()
         Me.SuspendLayout()
         '
         'gpEmployee
@@ -92,7 +100,6 @@ Partial Class frmEmployee
         'btnCancel
         '
         Me.btnCancel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnCancel.Image = CType(resources.GetObject("btnCancel.Image"), System.Drawing.Image)
         Me.btnCancel.Location = New System.Drawing.Point(180, 223)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(30, 27)
@@ -103,7 +110,6 @@ Partial Class frmEmployee
         'btnSave
         '
         Me.btnSave.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
         Me.btnSave.Location = New System.Drawing.Point(146, 223)
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Size = New System.Drawing.Size(30, 27)
@@ -319,7 +325,6 @@ Partial Class frmEmployee
         'btnResetSearch
         '
         Me.btnResetSearch.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnResetSearch.Image = CType(resources.GetObject("btnResetSearch.Image"), System.Drawing.Image)
         Me.btnResetSearch.Location = New System.Drawing.Point(792, 44)
         Me.btnResetSearch.Name = "btnResetSearch"
         Me.btnResetSearch.Size = New System.Drawing.Size(27, 27)
@@ -402,7 +407,6 @@ Partial Class frmEmployee
         'btnAdd
         '
         Me.btnAdd.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAdd.Image = CType(resources.GetObject("btnAdd.Image"), System.Drawing.Image)
         Me.btnAdd.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.Text = "Agregar"
@@ -410,7 +414,6 @@ Partial Class frmEmployee
         'btnCopy
         '
         Me.btnCopy.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnCopy.Image = CType(resources.GetObject("btnCopy.Image"), System.Drawing.Image)
         Me.btnCopy.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnCopy.Name = "btnCopy"
         Me.btnCopy.Text = "Copiar"
@@ -419,7 +422,6 @@ Partial Class frmEmployee
         '
         Me.btnEdit.BeginGroup = True
         Me.btnEdit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnEdit.Image = CType(resources.GetObject("btnEdit.Image"), System.Drawing.Image)
         Me.btnEdit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.Text = "Editar"
@@ -427,7 +429,6 @@ Partial Class frmEmployee
         'btnDelete
         '
         Me.btnDelete.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDelete.Image = CType(resources.GetObject("btnDelete.Image"), System.Drawing.Image)
         Me.btnDelete.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.Text = "Borrar"
@@ -435,7 +436,6 @@ Partial Class frmEmployee
         'btnRestore
         '
         Me.btnRestore.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnRestore.Image = CType(resources.GetObject("btnRestore.Image"), System.Drawing.Image)
         Me.btnRestore.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnRestore.Name = "btnRestore"
         Me.btnRestore.Text = "Restaurar"
@@ -445,7 +445,6 @@ Partial Class frmEmployee
         Me.btnPrint.BeginGroup = True
         Me.btnPrint.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnPrint.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnPrintRecord, Me.btnPrintList})
@@ -455,20 +454,17 @@ Partial Class frmEmployee
         '
         'btnPrintRecord
         '
-        Me.btnPrintRecord.Image = CType(resources.GetObject("btnPrintRecord.Image"), System.Drawing.Image)
         Me.btnPrintRecord.Name = "btnPrintRecord"
         Me.btnPrintRecord.Text = ""
         '
         'btnPrintList
         '
-        Me.btnPrintList.Image = CType(resources.GetObject("btnPrintList.Image"), System.Drawing.Image)
         Me.btnPrintList.Name = "btnPrintList"
         Me.btnPrintList.Text = ""
         '
         'btnExport
         '
         Me.btnExport.BeginGroup = True
-        Me.btnExport.Image = CType(resources.GetObject("btnExport.Image"), System.Drawing.Image)
         Me.btnExport.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnExport.Name = "btnExport"
         Me.btnExport.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.Both
@@ -479,7 +475,6 @@ Partial Class frmEmployee
         '
         'btnExportPdf
         '
-        Me.btnExportPdf.Image = CType(resources.GetObject("btnExportPdf.Image"), System.Drawing.Image)
         Me.btnExportPdf.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnExportPdf.Name = "btnExportPdf"
         Me.btnExportPdf.Text = ""
@@ -487,7 +482,6 @@ Partial Class frmEmployee
         'btnExportExcel
         '
         Me.btnExportExcel.Enabled = False
-        Me.btnExportExcel.Image = CType(resources.GetObject("btnExportExcel.Image"), System.Drawing.Image)
         Me.btnExportExcel.Name = "btnExportExcel"
         Me.btnExportExcel.Text = ""
         '
@@ -495,7 +489,6 @@ Partial Class frmEmployee
         '
         Me.btnNavigate.BeginGroup = True
         Me.btnNavigate.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnNavigate.Image = CType(resources.GetObject("btnNavigate.Image"), System.Drawing.Image)
         Me.btnNavigate.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNavigate.Name = "btnNavigate"
         Me.btnNavigate.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnPrevious, Me.btnNext})
@@ -506,14 +499,12 @@ Partial Class frmEmployee
         'btnPrevious
         '
         Me.btnPrevious.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrevious.Image = CType(resources.GetObject("btnPrevious.Image"), System.Drawing.Image)
         Me.btnPrevious.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrevious.Name = "btnPrevious"
         Me.btnPrevious.Text = "Anterior"
         '
         'btnNext
         '
-        Me.btnNext.Image = CType(resources.GetObject("btnNext.Image"), System.Drawing.Image)
         Me.btnNext.Name = "btnNext"
         Me.btnNext.Text = "Siguente"
         '
@@ -521,7 +512,6 @@ Partial Class frmEmployee
         '
         Me.btnHelp.BeginGroup = True
         Me.btnHelp.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnHelp.Image = CType(resources.GetObject("btnHelp.Image"), System.Drawing.Image)
         Me.btnHelp.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnHelp.Name = "btnHelp"
         Me.btnHelp.Text = "Ayuda"
@@ -530,7 +520,6 @@ Partial Class frmEmployee
         '
         Me.btnClose.BeginGroup = True
         Me.btnClose.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.btnClose.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Text = "Cerrar"
@@ -545,13 +534,75 @@ Partial Class frmEmployee
         Me.Controls.Add(Me.gpDatagrid)
         Me.Controls.Add(Me.gpEmployee)
         Me.Font = New System.Drawing.Font("PT Sans", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "frmEmployee"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Empleados"
         Me.gpEmployee.ResumeLayout(False)
         Me.gpEmployee.PerformLayout()
+        '
+        'txtEmployeeNumber
+        '
+        Me.txtEmployeeNumber.Location = New System.Drawing.Point(12, 8)
+        Me.txtEmployeeNumber.Name = "txtEmployeeNumber"
+        Me.txtEmployeeNumber.Size = New System.Drawing.Size(220, 24)
+        Me.pnlCommands.Controls.Add(Me.txtEmployeeNumber)
+        '
+        'chkAutoNumber
+        '
+        Me.chkAutoNumber.Location = New System.Drawing.Point(242, 8)
+        Me.chkAutoNumber.Name = "chkAutoNumber"
+        Me.chkAutoNumber.Size = New System.Drawing.Size(220, 24)
+        Me.pnlCommands.Controls.Add(Me.chkAutoNumber)
+        '
+        'cboDepartment
+        '
+        Me.cboDepartment.Location = New System.Drawing.Point(472, 8)
+        Me.cboDepartment.Name = "cboDepartment"
+        Me.cboDepartment.Size = New System.Drawing.Size(220, 24)
+        Me.pnlCommands.Controls.Add(Me.cboDepartment)
+        '
+        'txtMobile
+        '
+        Me.txtMobile.Location = New System.Drawing.Point(702, 8)
+        Me.txtMobile.Name = "txtMobile"
+        Me.txtMobile.Size = New System.Drawing.Size(220, 24)
+        Me.pnlCommands.Controls.Add(Me.txtMobile)
+        '
+        'txtSalary
+        '
+        Me.txtSalary.Location = New System.Drawing.Point(932, 8)
+        Me.txtSalary.Name = "txtSalary"
+        Me.txtSalary.Size = New System.Drawing.Size(220, 24)
+        Me.pnlCommands.Controls.Add(Me.txtSalary)
+        '
+        'lblCount
+        '
+        Me.lblCount.AutoSize = True
+        Me.lblCount.Location = New System.Drawing.Point(12, 4)
+        Me.lblCount.Name = "lblCount"
+        Me.SearchPanel.Controls.Add(Me.lblCount)
+        '
+        'SearchPanel
+        '
+        Me.SearchPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.SearchPanel.Name = "SearchPanel"
+        Me.SearchPanel.Size = New System.Drawing.Size(490, 28)
+        '
+        'pnlHeader
+        '
+        Me.pnlHeader.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnlHeader.Name = "pnlHeader"
+        Me.pnlHeader.Size = New System.Drawing.Size(490, 4)
+        '
+        'pnlCommands
+        '
+        Me.pnlCommands.Location = New System.Drawing.Point(1, 305)
+        Me.pnlCommands.Name = "pnlCommands"
+        Me.pnlCommands.Size = New System.Drawing.Size(1366, 36)
+        Me.Controls.Add(Me.pnlCommands)
+        Me.Controls.Add(Me.SearchPanel)
+        Me.Controls.Add(Me.pnlHeader)
         Me.gpDatagrid.ResumeLayout(False)
         Me.gpDatagrid.PerformLayout()
         CType(Me.gridEmployee, System.ComponentModel.ISupportInitialize).EndInit()
@@ -604,4 +655,13 @@ Partial Class frmEmployee
     Friend WithEvents btnNext As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents btnHelp As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents btnClose As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents txtEmployeeNumber As System.Windows.Forms.TextBox
+    Friend WithEvents chkAutoNumber As System.Windows.Forms.CheckBox
+    Friend WithEvents cboDepartment As System.Windows.Forms.ComboBox
+    Friend WithEvents txtMobile As System.Windows.Forms.TextBox
+    Friend WithEvents txtSalary As System.Windows.Forms.TextBox
+    Friend WithEvents lblCount As System.Windows.Forms.Label
+    Friend WithEvents SearchPanel As System.Windows.Forms.Panel
+    Friend WithEvents pnlHeader As System.Windows.Forms.Panel
+    Friend WithEvents pnlCommands As System.Windows.Forms.Panel
 End Class

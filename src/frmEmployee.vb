@@ -25,7 +25,7 @@ Partial Class frmEmployee
     ''' Sends a key to one toolbar action. Each key code is read through Support.ResourceReader,
     ''' only the first matching branch runs, and a key that matches none does nothing.
     ''' </summary>
-    Private Sub HandleShortcutKeys(sender As Object, e As KeyEventArgs)
+    Private Sub HandleShortcutKeys(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Dim keyCode As Keys = e.KeyCode
         If CInt(keyCode) = Support.ResourceReader.ReadInt32(41556) Then
             ' The action runs only while its button is enabled, so a shortcut cannot reach an
@@ -48,7 +48,7 @@ Partial Class frmEmployee
             Me.ResetControlStates(sender, e)
         ElseIf CInt(keyCode) = Support.ResourceReader.ReadInt32(41576) Then
             If PrintButton.Enabled Then
-                Me.SaveEmployee2(sender, e)
+                Me.PrintGrid(sender, e)
             End If
         ElseIf CInt(keyCode) = Support.ResourceReader.ReadInt32(41580) Then
             ' Export also needs the button to be visible. And does not short-circuit, so both

@@ -10,7 +10,7 @@ Partial Public Class frmSupplier
         modProgressBar.DisplayProgress()
         strsql = SqlSupplier
         If CtrlSearch Then
-            Dim MySearch As String = InputBox(RS(32) & " " & cDeleteUnderline(GridView1.Columns(ColSelected).HeaderText))
+            Dim MySearch As String = InputBox(RS(32) & " " & cDeleteUnderline(GridView1.Columns(ColSelected).Caption))
             ' An empty answer, which is also what Cancel gives, adds neither a WHERE nor an ORDER
             ' BY, so the full list loads unsorted.
             If Not MySearch = String.Empty Then

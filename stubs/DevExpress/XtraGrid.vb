@@ -464,6 +464,13 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
+        ''' <summary>The column at a position given as a Long.</summary>
+        Default Public Overloads ReadOnly Property Item(ByVal index As Long) As GridColumn
+            Get
+                Return MyBase.Item(CInt(index))
+            End Get
+        End Property
+
         Public Function ColumnByFieldName(ByVal fieldName As String) As GridColumn
             Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
         End Function

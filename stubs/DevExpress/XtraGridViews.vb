@@ -234,6 +234,24 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        ''' <summary>Focus moves to the first, previous or next row, staying inside the rows.</summary>
+        Public Sub MoveFirst()
+            If RowCount > 0 Then FocusedRowHandle = 0
+        End Sub
+
+        Public Sub MovePrev()
+            If FocusedRowHandle > 0 Then FocusedRowHandle = FocusedRowHandle - 1
+        End Sub
+
+        Public Sub MoveNext()
+            If FocusedRowHandle < RowCount - 1 Then FocusedRowHandle = FocusedRowHandle + 1
+        End Sub
+
+        ''' <summary>Shows the rows again from the data source (RefreshData).</summary>
+        Public Sub Refresh()
+            RefreshData()
+        End Sub
+
         Public ReadOnly Property DataRowCount As Integer
             Get
                 Return RowCount
