@@ -3,7 +3,6 @@ Partial Class frmInvBillMain
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmInvBillMain))
         Dim GridLevelNode1 As DevExpress.XtraGrid.GridLevelNode = New DevExpress.XtraGrid.GridLevelNode()
         Me.mtlbrPosMaintenance = New DevComponents.DotNetBar.Metro.MetroToolbar()
         Me.lblScreenHeader = New DevComponents.DotNetBar.LabelX()
@@ -82,7 +81,6 @@ Partial Class frmInvBillMain
         'btnNew
         '
         Me.btnNew.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnNew.Image = CType(resources.GetObject("btnNew.Image"), System.Drawing.Image)
         Me.btnNew.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNew.Name = "btnNew"
         Me.btnNew.Text = "New"
@@ -91,7 +89,6 @@ Partial Class frmInvBillMain
         'btnEdit
         '
         Me.btnEdit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnEdit.Image = CType(resources.GetObject("btnEdit.Image"), System.Drawing.Image)
         Me.btnEdit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.Text = "Edit"
@@ -101,7 +98,6 @@ Partial Class frmInvBillMain
         '
         Me.btnSearchClient.BeginGroup = True
         Me.btnSearchClient.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSearchClient.Image = CType(resources.GetObject("btnSearchClient.Image"), System.Drawing.Image)
         Me.btnSearchClient.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSearchClient.Name = "btnSearchClient"
         Me.btnSearchClient.Text = "Search Client"
@@ -109,7 +105,6 @@ Partial Class frmInvBillMain
         'btnSearchItem
         '
         Me.btnSearchItem.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSearchItem.Image = CType(resources.GetObject("btnSearchItem.Image"), System.Drawing.Image)
         Me.btnSearchItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSearchItem.Name = "btnSearchItem"
         Me.btnSearchItem.Text = "Search Item"
@@ -117,7 +112,6 @@ Partial Class frmInvBillMain
         'btnQtyPrice
         '
         Me.btnQtyPrice.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnQtyPrice.Image = CType(resources.GetObject("btnQtyPrice.Image"), System.Drawing.Image)
         Me.btnQtyPrice.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnQtyPrice.Name = "btnQtyPrice"
         Me.btnQtyPrice.Text = "Qty/Price"
@@ -126,7 +120,6 @@ Partial Class frmInvBillMain
         '
         Me.btnSave.BeginGroup = True
         Me.btnSave.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
         Me.btnSave.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Text = "Save"
@@ -135,7 +128,6 @@ Partial Class frmInvBillMain
         '
         Me.btnRefresh.BeginGroup = True
         Me.btnRefresh.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnRefresh.Image = CType(resources.GetObject("btnRefresh.Image"), System.Drawing.Image)
         Me.btnRefresh.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnRefresh.Name = "btnRefresh"
         Me.btnRefresh.Text = "Refresh"
@@ -147,7 +139,6 @@ Partial Class frmInvBillMain
         Me.btnNavigate.BeginGroup = True
         Me.btnNavigate.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnNavigate.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnNavigate.Image = CType(resources.GetObject("btnNavigate.Image"), System.Drawing.Image)
         Me.btnNavigate.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNavigate.Name = "btnNavigate"
         Me.btnNavigate.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnFirst, Me.btnPrevious, Me.btnNext, Me.btnLast})
@@ -156,26 +147,22 @@ Partial Class frmInvBillMain
         '
         'btnFirst
         '
-        Me.btnFirst.Image = CType(resources.GetObject("btnFirst.Image"), System.Drawing.Image)
         Me.btnFirst.Name = "btnFirst"
         Me.btnFirst.Text = "First"
         '
         'btnPrevious
         '
-        Me.btnPrevious.Image = CType(resources.GetObject("btnPrevious.Image"), System.Drawing.Image)
         Me.btnPrevious.Name = "btnPrevious"
         Me.btnPrevious.Text = "Previous"
         '
         'btnNext
         '
-        Me.btnNext.Image = CType(resources.GetObject("btnNext.Image"), System.Drawing.Image)
         Me.btnNext.Name = "btnNext"
         Me.btnNext.Text = "Next"
         Me.btnNext.Visible = False
         '
         'btnLast
         '
-        Me.btnLast.Image = CType(resources.GetObject("btnLast.Image"), System.Drawing.Image)
         Me.btnLast.Name = "btnLast"
         Me.btnLast.Text = "Last"
         Me.btnLast.Visible = False
@@ -184,7 +171,6 @@ Partial Class frmInvBillMain
         '
         Me.btnPrint.BeginGroup = True
         Me.btnPrint.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.SubItemsExpandWidth = 10
@@ -195,7 +181,6 @@ Partial Class frmInvBillMain
         '
         Me.btnPrintMenu.BeginGroup = True
         Me.btnPrintMenu.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrintMenu.Image = CType(resources.GetObject("btnPrintMenu.Image"), System.Drawing.Image)
         Me.btnPrintMenu.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrintMenu.Name = "btnPrintMenu"
         Me.btnPrintMenu.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.DisplayOnHover
@@ -206,7 +191,6 @@ Partial Class frmInvBillMain
         'btnPrintBill
         '
         Me.btnPrintBill.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrintBill.Image = CType(resources.GetObject("btnPrintBill.Image"), System.Drawing.Image)
         Me.btnPrintBill.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrintBill.Name = "btnPrintBill"
         Me.btnPrintBill.Text = "Print"
@@ -214,7 +198,6 @@ Partial Class frmInvBillMain
         'btnPrintItemBarcode
         '
         Me.btnPrintItemBarcode.GlobalItem = False
-        Me.btnPrintItemBarcode.Image = CType(resources.GetObject("btnPrintItemBarcode.Image"), System.Drawing.Image)
         Me.btnPrintItemBarcode.Name = "btnPrintItemBarcode"
         Me.btnPrintItemBarcode.Text = "Item Bar"
         '
@@ -222,7 +205,6 @@ Partial Class frmInvBillMain
         '
         Me.btnOther.BeginGroup = True
         Me.btnOther.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnOther.Image = CType(resources.GetObject("btnOther.Image"), System.Drawing.Image)
         Me.btnOther.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnOther.Name = "btnOther"
         Me.btnOther.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnHelp, Me.btnAbout})
@@ -233,14 +215,12 @@ Partial Class frmInvBillMain
         'btnHelp
         '
         Me.btnHelp.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnHelp.Image = CType(resources.GetObject("btnHelp.Image"), System.Drawing.Image)
         Me.btnHelp.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnHelp.Name = "btnHelp"
         Me.btnHelp.Text = "Help"
         '
         'btnAbout
         '
-        Me.btnAbout.Image = CType(resources.GetObject("btnAbout.Image"), System.Drawing.Image)
         Me.btnAbout.Name = "btnAbout"
         Me.btnAbout.Text = "About"
         '
@@ -248,7 +228,6 @@ Partial Class frmInvBillMain
         '
         Me.btnClose.BeginGroup = True
         Me.btnClose.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.btnClose.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Text = "Close"
@@ -296,7 +275,6 @@ Partial Class frmInvBillMain
         Me.btnDeleteLine.FlatAppearance.MouseOverBackColor = System.Drawing.Color.MediumPurple
         Me.btnDeleteLine.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnDeleteLine.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnDeleteLine.Image = CType(resources.GetObject("btnDeleteLine.Image"), System.Drawing.Image)
         Me.btnDeleteLine.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnDeleteLine.Location = New System.Drawing.Point(840, 10)
         Me.btnDeleteLine.Name = "btnDeleteLine"
@@ -392,7 +370,6 @@ Partial Class frmInvBillMain
         'btnPrintClientBarcode
         '
         Me.btnPrintClientBarcode.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrintClientBarcode.Image = CType(resources.GetObject("btnPrintClientBarcode.Image"), System.Drawing.Image)
         Me.btnPrintClientBarcode.Location = New System.Drawing.Point(8, 22)
         Me.btnPrintClientBarcode.Name = "btnPrintClientBarcode"
         Me.btnPrintClientBarcode.Size = New System.Drawing.Size(89, 32)
@@ -436,7 +413,6 @@ Partial Class frmInvBillMain
         Me.Controls.Add(Me.gbBillMaster)
         Me.Controls.Add(Me.mtlbrPosMaintenance)
         Me.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "frmInvBillMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -451,4 +427,38 @@ Partial Class frmInvBillMain
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents mtlbrPosMaintenance As DevComponents.DotNetBar.Metro.MetroToolbar
+    Friend WithEvents lblScreenHeader As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnNew As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnEdit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSearchClient As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSearchItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnQtyPrice As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSave As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNavigate As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnFirst As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrevious As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNext As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnLast As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrintMenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrintBill As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrintItemBarcode As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnOther As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnHelp As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAbout As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnClose As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents gbBillMaster As System.Windows.Forms.GroupBox
+    Friend WithEvents gbBillDetailList As System.Windows.Forms.GroupBox
+    Friend WithEvents btnDeleteLine As System.Windows.Forms.Button
+    Friend WithEvents dtmBillDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblBillDate As System.Windows.Forms.Label
+    Friend WithEvents dtmBillTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblBillTime As System.Windows.Forms.Label
+    Friend WithEvents gridBillDetails As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gridViewBillDetails As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnPrintClientBarcode As System.Windows.Forms.Button
+    Friend WithEvents lblClient As System.Windows.Forms.Label
+    Friend WithEvents lblItem As System.Windows.Forms.Label
+    Friend WithEvents txtBillNb As System.Windows.Forms.TextBox
 End Class
