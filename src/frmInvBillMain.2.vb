@@ -13,7 +13,7 @@ Partial Public Class frmInvBillMain
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
         If DatabaseModule.IsUpdating Then
             ' The grid is rebuilt only while IsUpdating is set.
-            Me.InvoiceGrid.DataSource = Me.BuildInvoiceTable(False, DatabaseModule.LongValue)
+            Me.gridBillDetails.DataSource = Me.BuildInvoiceTable(False, DatabaseModule.LongValue)
             Me.ConfigureGridColumns()
             Me.Refresh()
         End If

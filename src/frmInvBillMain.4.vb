@@ -84,7 +84,7 @@ Partial Public Class frmInvBillMain
         Dim bFocused As Boolean = txtSearch.Focus()
         lblCount.Text = StringTable2.GetString(29531) & nCount & StringTable2.GetString(29550)
         ' Each element is enabled only when its stored value is nonzero.
-        grdInvoice.Parent.Enabled = ResourceReader.ReadInt32(52884) <> 0
+        gridBillDetails.Parent.Enabled = ResourceReader.ReadInt32(52884) <> 0
         btnEdit.Enabled = ResourceReader.ReadInt32(52888) <> 0
         Return _invoiceTable
     End Function

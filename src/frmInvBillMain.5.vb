@@ -60,7 +60,7 @@ Partial Public Class frmInvBillMain
         lblCount.Text = StringTable2.GetString(29531) & count & StringTable2.GetString(29550)
 
         ' Any nonzero stored value enables grid editing or printing; zero disables it.
-        gvInvoices.OptionsBehavior.Editable = ConstantTable.ReadInt32(53016) <> 0
+        gridViewBillDetails.OptionsBehavior.Editable = ConstantTable.ReadInt32(53016) <> 0
         btnPrint.Enabled = ConstantTable.ReadInt32(53020) <> 0
 
         Return _invoiceTable

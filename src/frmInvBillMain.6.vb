@@ -9,43 +9,43 @@ Partial Public Class frmInvBillMain
     Public Sub GroupAllData()
         ' Grouping and group summaries are cleared first, so calling this again does not add a
         ' second set of group summary items.
-        Me.gvBill.ClearGrouping()
-        Me.gvBill.GroupSummary.Clear()
-        Me.gvBill.OptionsView.ShowFooter = True
-        Me.gvBill.OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleAlways
+        Me.gridViewBillDetails.ClearGrouping()
+        Me.gridViewBillDetails.GroupSummary.Clear()
+        Me.gridViewBillDetails.OptionsView.ShowFooter = True
+        Me.gridViewBillDetails.OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleAlways
         Dim lColumn As DevExpress.XtraGrid.Columns.GridColumn
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
 
-        lColumn = Me.gvBill.Columns.ColumnByFieldName("Num")
+        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName("Num")
         ' A Custom summary shows a value only when the view's custom summary event supplies one.
         ' ColumnByFieldName returns Nothing for a missing field, so each named field must exist in
         ' the bound data.
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
         lColumn.SummaryItem.DisplayFormat = lgc.getMsg(31518)
-        Dim oColumn As DevExpress.XtraGrid.GridGroupSummaryItem = CType(Me.gvBill.GroupSummary.Add(SummaryItemType.Custom, "Num"), DevExpress.XtraGrid.GridGroupSummaryItem)
+        Dim oColumn As DevExpress.XtraGrid.GridGroupSummaryItem = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "Num"), DevExpress.XtraGrid.GridGroupSummaryItem)
 
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
-        lColumn = Me.gvBill.Columns.ColumnByFieldName("AmountTotal")
+        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName("AmountTotal")
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
         lColumn.SummaryItem.DisplayFormat = lgc.getMsg(99053)
 
-        oColumn = CType(Me.gvBill.GroupSummary.Add(SummaryItemType.Custom, "AmountTotal"), DevExpress.XtraGrid.GridGroupSummaryItem)
+        oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "AmountTotal"), DevExpress.XtraGrid.GridGroupSummaryItem)
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
 
-        lColumn = Me.gvBill.Columns.ColumnByFieldName(lgc.getMsg(85296))
+        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName(lgc.getMsg(85296))
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
         lColumn.SummaryItem.DisplayFormat = lgc.getMsg(99090)
-        oColumn = CType(Me.gvBill.GroupSummary.Add(SummaryItemType.Custom, lgc.getMsg(85296)), DevExpress.XtraGrid.GridGroupSummaryItem)
+        oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, lgc.getMsg(85296)), DevExpress.XtraGrid.GridGroupSummaryItem)
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
 
-        lColumn = Me.gvBill.Columns.ColumnByFieldName("NumberBill")
+        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName("NumberBill")
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
         lColumn.SummaryItem.DisplayFormat = lgc.getMsg(31559)
-        oColumn = CType(Me.gvBill.GroupSummary.Add(SummaryItemType.Custom, "NumberBill"), DevExpress.XtraGrid.GridGroupSummaryItem)
+        oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "NumberBill"), DevExpress.XtraGrid.GridGroupSummaryItem)
     End Sub
     Private Sub OnFormLoad2(ByVal sender As Object, ByVal e As System.EventArgs)
         Call EditToolBar(Me)
@@ -92,21 +92,21 @@ Partial Public Class frmInvBillMain
         Call ShowBillDetail()
     End Sub
     Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.GridControl1.DataSource = BuildInvoiceTable(False, 0)
+        Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
         Call ConfigureGridColumns()
         Me.Refresh()
     End Sub
     Private Sub OnProcessBills(ByVal sender As Object, ByVal e As System.EventArgs)
-        If TryCast(Me.GridControl1.MainView, GridView).RowCount = 0 Then
+        If TryCast(Me.gridBillDetails.MainView, GridView).RowCount = 0 Then
         Else
             Try
                 ' Any failure reading or converting the cell goes to the Catch, and nothing opens.
-                _lastBillCount = CLng(Me.gvBill.GetRowCellValue(Me.gvBill.FocusedRowHandle, Me.gvBill.Columns.ColumnByFieldName(lgc.getMsg(96471))))
+                _lastBillCount = CLng(Me.gridViewBillDetails.GetRowCellValue(Me.gridViewBillDetails.FocusedRowHandle, Me.gridViewBillDetails.Columns.ColumnByFieldName(lgc.getMsg(96471))))
                 ' Only a positive value in the focused row opens the detail.
                 If IsNothing(_lastBillCount) Or (_lastBillCount > 0) = False Then
                     Exit Sub
                 End If
-                If TryCast(Me.GridControl1.MainView, GridView).RowCount = 0 Then
+                If TryCast(Me.gridBillDetails.MainView, GridView).RowCount = 0 Then
                     Exit Sub
                 End If
                 ' The flags are true only while ShowBillDetail runs, and they are cleared as soon
@@ -131,7 +131,7 @@ Partial Public Class frmInvBillMain
                 Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(232), "")
                 Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(10647), "")
                 Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(10650), "")
-                Me.GridControl1.DataSource = BuildInvoiceTable(False, 0)
+                Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
                 Call ConfigureGridColumns()
                 Me.Refresh()
             End If
@@ -145,13 +145,13 @@ Partial Public Class frmInvBillMain
         End If
     End Sub
     Private Sub OnReloadClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.gvBill.ClearGrouping()
-        Me.gvBill.GroupSummary.Clear()
-        Me.GridControl1.DataSource = BuildInvoiceTable(False, 0)
+        Me.gridViewBillDetails.ClearGrouping()
+        Me.gridViewBillDetails.GroupSummary.Clear()
+        Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
         Call ConfigureGridColumns()
         Me.Refresh()
         ' This runs after ConfigureGridColumns, so hiding the column is the last setting applied.
-        Me.gvBill.Columns.ColumnByFieldName(lgc.getMsg(87861)).Visible = False
+        Me.gridViewBillDetails.Columns.ColumnByFieldName(lgc.getMsg(87861)).Visible = False
     End Sub
 
 End Class

@@ -16,8 +16,8 @@ Partial Public Class frmInvBillMain
         Try
             ' Old columns and data are cleared first so indexes 0 to 8 refer to this load's
             ' columns.
-            grv_gdn_invoice_dtl.Columns.Clear()
-            gridM10.DataSource = Nothing
+            gridViewBillDetails.Columns.Clear()
+            gridBillDetails.DataSource = Nothing
             ConfigureGridColumns()
 
             ' The shared connection is opened only when closed and is left open afterwards.
@@ -25,7 +25,7 @@ Partial Public Class frmInvBillMain
                 DatabaseModule.Connection.Open()
             End If
 
-            nIndex01 = _database.GetSingleValue_II(DatabaseModule.SqlText, "fk_gdn_invoice_mst_id", gridM10)
+            nIndex01 = _database.GetSingleValue_II(DatabaseModule.SqlText, "fk_gdn_invoice_mst_id", gridBillDetails)
 
             ' A zero result blanks the label rather than showing a count.
             If nIndex01 <> 0 Then
@@ -36,7 +36,7 @@ Partial Public Class frmInvBillMain
 
             ' Columns are set by position, so the query must return at least nine columns in
             ' this order. With fewer, an exception is raised and caught below.
-            With grv_gdn_invoice_dtl
+            With gridViewBillDetails
                 .Columns(0).Caption = ""
                 .Columns(0).Visible = False
                 .Columns(1).Caption = ""
@@ -67,7 +67,7 @@ Partial Public Class frmInvBillMain
 
                 Me.Refresh()
 
-                grvDetailView = CType(gridM10.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                grvDetailView = CType(gridBillDetails.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                 ' DefaultFont is shared, so this changes the default for every DevExpress
                 ' appearance in the process, not only this grid.
                 DevExpress.Utils.AppearanceObject.DefaultFont = New Font("", 8.25F)
@@ -79,7 +79,7 @@ Partial Public Class frmInvBillMain
                     .OptionsCustomization.AllowFilter = False
                 End With
 
-                With grv_gdn_invoice_dtl
+                With gridViewBillDetails
                     .IndicatorWidth = 30
                     .RowHeight = 20
                     .OptionsView.ShowFooter = True
@@ -94,7 +94,7 @@ Partial Public Class frmInvBillMain
                     .OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleAlways
                 End With
 
-                grv_gdn_invoice_dtl.OptionsSelection.MultiSelect = False
+                gridViewBillDetails.OptionsSelection.MultiSelect = False
                 ' Printing is enabled only when every step above finished without an
                 ' exception.
                 btnPrint.Enabled = True
