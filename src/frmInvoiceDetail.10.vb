@@ -22,7 +22,7 @@ Partial Public Class frmInvoiceDetail
         ' Single quotes are doubled before the code is spliced into the SQL text, so a quote in
         ' the code cannot end the literal early. The barcode check box and UseAlternateQuery
         ' choose between two query texts.
-        If BoolConverter.Invoke(chkBarcode) And If(AppFlags.UseAlternateQuery, 1, 0) = ResourceReader.ReadInt32(67776) Then
+        If BoolConverter.Invoke(_printBarcodeCheckBox) And If(AppFlags.UseAlternateQuery, 1, 0) = ResourceReader.ReadInt32(67776) Then
             DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(123087), Replace(strItemCode, "'", "''"), StringTable2.GetString(10035))
         Else
             DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(123701), Replace(strItemCode, "'", "''"), StringTable2.GetString(10035))
@@ -34,23 +34,23 @@ Partial Public Class frmInvoiceDetail
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmdSelect)
         ' Taken before any row is added. The new line is then addressed at this index, so it must
         ' stay the count from before the add.
-        lngRowCount = KestrelHolder.GetLimit(dgvItems)
+        lngRowCount = KestrelHolder.GetLimit(_dataGridView)
         InstanceHolder109.Invoke(DatabaseModule.Reader)
         If RavenHolder.Invoke(DatabaseModule.Reader) Then
             blnNotFound = ResourceReader.ReadInt32(67784) <> 0
             ' Scans the existing lines for the same item. Exit For stops at the first match, so if
             ' the code appears twice only one line is changed.
-            For intRow = ResourceReader.ReadInt32(67788) To KestrelHolder.GetLimit(dgvItems) - ResourceReader.ReadInt32(67792) Step ResourceReader.ReadInt32(67856)
-                If OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67796))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67800) <> 0) Then
-                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67804)), SlotHolder026.Execute(SharedHolder124.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67808)))) + ResourceReader.ReadDouble(67812), StringTable2.GetString(10638)))
-                    dblAmount = SharedHolder124.Execute(StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67820))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67824)))))
+            For intRow = ResourceReader.ReadInt32(67788) To KestrelHolder.GetLimit(_dataGridView) - ResourceReader.ReadInt32(67792) Step ResourceReader.ReadInt32(67856)
+                If OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67796))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67800) <> 0) Then
+                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67804)), SlotHolder026.Execute(SharedHolder124.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67808)))) + ResourceReader.ReadDouble(67812), StringTable2.GetString(10638)))
+                    dblAmount = SharedHolder124.Execute(StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67820))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67824)))))
                     ' The discount is either kept from a cell as it stands or worked out from the
                     ' new amount and a rate cell, then taken off the amount.
                     If BatchHolder2.Invoke(chkDiscountAmount) Then
-                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67828)), BudgetHolder2.Execute(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67832)))))
+                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67828)), BudgetHolder2.Execute(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67832)))))
                     Else
-                        dblDiscount = SharedHolder124.Execute(SelfHolder077.Execute(StockTransfers.Execute(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67836)))), ResourceReader.ReadInt32(67840)))
-                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), intRow)), ResourceReader.ReadInt32(67844)), dblAmount - dblDiscount)
+                        dblDiscount = SharedHolder124.Execute(SelfHolder077.Execute(StockTransfers.Execute(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67836)))), ResourceReader.ReadInt32(67840)))
+                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67844)), dblAmount - dblDiscount)
                     End If
                     ' Totals are refreshed right after the matched line changes, before the loop
                     ' exits.
@@ -66,7 +66,7 @@ Partial Public Class frmInvoiceDetail
                 ' common exit itself, because it skips that tail; drop one here and this path
                 ' leaves them undone.
                 If AppFlags.IsQuietMode Then
-                    If If(KestrelHolder.GetLimit(dgvItems) < ResourceReader.ReadInt32(67864), 1, 0) = ResourceReader.ReadInt32(67868) Then
+                    If If(KestrelHolder.GetLimit(_dataGridView) < ResourceReader.ReadInt32(67864), 1, 0) = ResourceReader.ReadInt32(67868) Then
                         SelfHolder112.Execute(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(67872), ResourceReader.ReadInt32(67876))
                         ReaderCloser.Invoke(DatabaseModule.Reader)
                         SlotHolder062.Invoke(cmdSelect)
@@ -76,25 +76,25 @@ Partial Public Class frmInvoiceDetail
                         Return blnResult
                     End If
                 End If
-                Dim rowsItems As DataGridViewRowCollection = Holder41.Invoke(dgvItems)
+                Dim rowsItems As DataGridViewRowCollection = Holder41.Invoke(_dataGridView)
                 arrCells = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(67884))
                 arrCells(ResourceReader.ReadInt32(67888)) = lngRowCount
                 ProtectedSelfHolder130.Invoke(rowsItems, arrCells)
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67892)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67896)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8985))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67900)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9004))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67904)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(124523))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67908)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9027)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67912)), StringTable2.GetString(18971))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67916)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18453))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67920)), StringTable2.GetString(10638))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67924)), StringTable2.GetString(12928))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67892)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67896)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8985))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67900)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9004))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67904)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(124523))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67908)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9027)))), StringTable2.GetString(10638)))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67912)), StringTable2.GetString(18971))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67916)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18453))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67920)), StringTable2.GetString(10638))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67924)), StringTable2.GetString(12928))
                 ' Built from two cells of the new row, so the cells written above must be filled
                 ' before this line runs.
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67928)), StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67932))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67936)))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67940)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18495))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67944)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18510))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), CInt(lngRowCount))), ResourceReader.ReadInt32(67948)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18529))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67928)), StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67932))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67936)))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67940)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18495))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67944)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18510))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67948)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18529))))
                 RecalculateTotals()
                 blnResult = ResourceReader.ReadInt32(67952) <> 0
             End If

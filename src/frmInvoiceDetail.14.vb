@@ -23,7 +23,7 @@ Partial Public Class frmInvoiceDetail
                 Dim decABillValue, decPRBillValue, decUnitPrice As Double
                 Dim decABillRate, decPRBillRate, decAmount As Double
 
-                With dgv_ItemRates
+                With _dataGridView
                     ' A blank quantity or unit price stops here, before any cell is written. Text
                     ' that is not blank but cannot be read as a number makes CDbl throw instead.
                     If Trim(.Item("col_Qty", e.RowIndex).Value) = "" Then Exit Sub
@@ -91,7 +91,7 @@ Partial Public Class frmInvoiceDetail
                 Dim decABillValue, decPRBillValue, decUnitPrice As Double
                 Dim decABillRate, decPRBillRate, decAmount As Double
 
-                With dgv_ItemRates
+                With _dataGridView
                     If Trim(.Item("col_Qty", e.RowIndex).Value) = "" Then Exit Sub
                     If Trim(.Item("col_UnitPrice", e.RowIndex).Value) = "" Then Exit Sub
                     If e.ColumnIndex = Me.col_Qty.Index Then
@@ -162,7 +162,7 @@ Partial Public Class frmInvoiceDetail
                 Dim decABillValue, decPRBillValue, decUnitPrice As Double
                 Dim decABillRate, decPRBillRate, decAmount As Double
 
-                With dgv_ItemRates
+                With _dataGridView
                     If Trim(.Item("col_Qty", e.RowIndex).Value) = "" Then Exit Sub
                     If Trim(.Item("col_UnitPrice", e.RowIndex).Value) = "" Then Exit Sub
                     If e.ColumnIndex = Me.col_Qty.Index Then

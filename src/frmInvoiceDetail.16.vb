@@ -2,13 +2,13 @@ Partial Public Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
     Private Sub LoadInvoiceDetail(Optional ByVal invoiceNo As String = "")
-        Support.Holder114.Invoke(txtInvoiceNo)
-        Support.ValueAssigner.Invoke(txtInvoiceNo, "")
+        Support.Holder114.Invoke(_invoiceIdTextBox)
+        Support.ValueAssigner.Invoke(_invoiceIdTextBox, "")
 
-        Support.Holder114.Invoke(txtParty)
+        Support.Holder114.Invoke(_customerNameTextBox)
         Support.Holder114.Invoke(txtDate)
-        Support.Holder114.Invoke(txtAddress)
-        Support.Holder114.Invoke(txtPhone)
+        Support.Holder114.Invoke(_addressTextBox)
+        Support.Holder114.Invoke(_telephoneTextBox)
         Support.Holder114.Invoke(txtMobile)
 
         Support.DatabaseModule.SqlText = Support.InstanceHolder095.Execute(Support.StringTable2.GetString(124561), invoiceNo, Support.StringTable2.GetString(90057))
@@ -26,8 +26,8 @@ Partial Public Class frmInvoiceDetail
             Support.StatusBarHolder.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.SqlText)
             reader = Support.ProtectedSelfHolder095.Invoke(Support.DatabaseModule.Command)
             Do While Support.InstanceHolder109.Invoke(reader)
-                Support.SlotHolder075.Invoke(txtInvoiceNo, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14163))))
-                Support.ValueAssigner.Invoke(txtInvoiceNo, Support.Holder23.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))))
+                Support.SlotHolder075.Invoke(_invoiceIdTextBox, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14163))))
+                Support.ValueAssigner.Invoke(_invoiceIdTextBox, Support.Holder23.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))))
                 Support.SlotHolder075.Invoke(txtDate, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32563))))
 
                 If If(Support.SlotHolder106.Execute(Support.SelfHolder042.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635)))), "", Support.ResourceReader.ReadInt32(68860) <> 0) = Support.ResourceReader.ReadInt32(68864), 1, 0) = Support.ResourceReader.ReadInt32(68868) Then
@@ -38,7 +38,7 @@ Partial Public Class frmInvoiceDetail
                         parts(Support.ResourceReader.ReadInt32(68900)) = Support.StringTable2.GetString(344)
                         parts(Support.ResourceReader.ReadInt32(68904)) = Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635)))
                         parts(Support.ResourceReader.ReadInt32(68908)) = Support.StringTable2.GetString(24774)
-                        Support.SlotHolder075.Invoke(txtParty, Support.SharedHolder031.Execute(parts))
+                        Support.SlotHolder075.Invoke(_customerNameTextBox, Support.SharedHolder031.Execute(parts))
                     Else
                         parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(68912))
                         parts(Support.ResourceReader.ReadInt32(68916)) = ""
@@ -46,10 +46,10 @@ Partial Public Class frmInvoiceDetail
                         parts(Support.ResourceReader.ReadInt32(68924)) = Support.StringTable2.GetString(87827)
                         parts(Support.ResourceReader.ReadInt32(68928)) = Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635)))
                         parts(Support.ResourceReader.ReadInt32(68932)) = Support.StringTable2.GetString(24774)
-                        Support.SlotHolder075.Invoke(txtParty, Support.SharedHolder031.Execute(parts))
+                        Support.SlotHolder075.Invoke(_customerNameTextBox, Support.SharedHolder031.Execute(parts))
                     End If
                 Else
-                    Support.SlotHolder075.Invoke(txtParty, Support.DayHolder.Execute("", Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(27406)))))
+                    Support.SlotHolder075.Invoke(_customerNameTextBox, Support.DayHolder.Execute("", Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(27406)))))
                 End If
 
                 line1 = Support.SelfHolder042.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53461))))
@@ -69,7 +69,7 @@ Partial Public Class frmInvoiceDetail
                                 parts(Support.ResourceReader.ReadInt32(69008)) = line3
                                 parts(Support.ResourceReader.ReadInt32(69012)) = Support.StringTable2.GetString(69588)
                                 parts(Support.ResourceReader.ReadInt32(69016)) = line4
-                                Support.SlotHolder075.Invoke(txtAddress, Support.SharedHolder031.Execute(parts))
+                                Support.SlotHolder075.Invoke(_addressTextBox, Support.SharedHolder031.Execute(parts))
                             ElseIf If(Support.SlotHolder106.Execute(line2, "", Support.ResourceReader.ReadInt32(69020) <> 0) = Support.ResourceReader.ReadInt32(69024), 1, 0) = Support.ResourceReader.ReadInt32(69028) And Support.SlotHolder106.Execute(line3, "", Support.ResourceReader.ReadInt32(69032) <> 0) = Support.ResourceReader.ReadInt32(69036) Then
                                 parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(69040))
                                 parts(Support.ResourceReader.ReadInt32(69044)) = line1
@@ -77,7 +77,7 @@ Partial Public Class frmInvoiceDetail
                                 parts(Support.ResourceReader.ReadInt32(69052)) = line2
                                 parts(Support.ResourceReader.ReadInt32(69056)) = Support.StringTable2.GetString(69588)
                                 parts(Support.ResourceReader.ReadInt32(69060)) = line4
-                                Support.SlotHolder075.Invoke(txtAddress, Support.SharedHolder031.Execute(parts))
+                                Support.SlotHolder075.Invoke(_addressTextBox, Support.SharedHolder031.Execute(parts))
                             ElseIf Support.SlotHolder106.Execute(line2, "", Support.ResourceReader.ReadInt32(69064) <> 0) = Support.ResourceReader.ReadInt32(69068) And If(Support.SlotHolder106.Execute(line3, "", Support.ResourceReader.ReadInt32(69072) <> 0) = Support.ResourceReader.ReadInt32(69076), 1, 0) = Support.ResourceReader.ReadInt32(69080) Then
                                 parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(69084))
                                 parts(Support.ResourceReader.ReadInt32(69088)) = line1
@@ -85,9 +85,9 @@ Partial Public Class frmInvoiceDetail
                                 parts(Support.ResourceReader.ReadInt32(69096)) = line3
                                 parts(Support.ResourceReader.ReadInt32(69100)) = Support.StringTable2.GetString(69588)
                                 parts(Support.ResourceReader.ReadInt32(69104)) = line4
-                                Support.SlotHolder075.Invoke(txtAddress, Support.SharedHolder031.Execute(parts))
+                                Support.SlotHolder075.Invoke(_addressTextBox, Support.SharedHolder031.Execute(parts))
                             Else
-                                Support.SlotHolder075.Invoke(txtAddress, line1)
+                                Support.SlotHolder075.Invoke(_addressTextBox, line1)
                             End If
                             Support.SlotHolder052.Invoke(pnlAddress, Support.ResourceReader.ReadInt32(69108) <> 0)
                         Else
@@ -100,7 +100,7 @@ Partial Public Class frmInvoiceDetail
                                 parts(Support.ResourceReader.ReadInt32(69156)) = line3
                                 parts(Support.ResourceReader.ReadInt32(69160)) = Support.StringTable2.GetString(69588)
                                 parts(Support.ResourceReader.ReadInt32(69164)) = line4
-                                Support.SlotHolder075.Invoke(txtAddress, Support.SharedHolder031.Execute(parts))
+                                Support.SlotHolder075.Invoke(_addressTextBox, Support.SharedHolder031.Execute(parts))
                             ElseIf If(Support.SlotHolder106.Execute(line2, "", Support.ResourceReader.ReadInt32(69168) <> 0) = Support.ResourceReader.ReadInt32(69172), 1, 0) = Support.ResourceReader.ReadInt32(69176) And Support.SlotHolder106.Execute(line3, "", Support.ResourceReader.ReadInt32(69180) <> 0) = Support.ResourceReader.ReadInt32(69184) Then
                                 parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(69188))
                                 parts(Support.ResourceReader.ReadInt32(69192)) = line1
@@ -108,7 +108,7 @@ Partial Public Class frmInvoiceDetail
                                 parts(Support.ResourceReader.ReadInt32(69200)) = line2
                                 parts(Support.ResourceReader.ReadInt32(69204)) = Support.StringTable2.GetString(69588)
                                 parts(Support.ResourceReader.ReadInt32(69208)) = line4
-                                Support.SlotHolder075.Invoke(txtAddress, Support.SharedHolder031.Execute(parts))
+                                Support.SlotHolder075.Invoke(_addressTextBox, Support.SharedHolder031.Execute(parts))
                             ElseIf Support.SlotHolder106.Execute(line2, "", Support.ResourceReader.ReadInt32(69212) <> 0) = Support.ResourceReader.ReadInt32(69216) And If(Support.SlotHolder106.Execute(line3, "", Support.ResourceReader.ReadInt32(69220) <> 0) = Support.ResourceReader.ReadInt32(69224), 1, 0) = Support.ResourceReader.ReadInt32(69228) Then
                                 parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(69232))
                                 parts(Support.ResourceReader.ReadInt32(69236)) = line1
@@ -116,9 +116,9 @@ Partial Public Class frmInvoiceDetail
                                 parts(Support.ResourceReader.ReadInt32(69244)) = line3
                                 parts(Support.ResourceReader.ReadInt32(69248)) = Support.StringTable2.GetString(69588)
                                 parts(Support.ResourceReader.ReadInt32(69252)) = line4
-                                Support.SlotHolder075.Invoke(txtAddress, Support.SharedHolder031.Execute(parts))
+                                Support.SlotHolder075.Invoke(_addressTextBox, Support.SharedHolder031.Execute(parts))
                             Else
-                                Support.SlotHolder075.Invoke(txtAddress, line1)
+                                Support.SlotHolder075.Invoke(_addressTextBox, line1)
                             End If
                             Support.SlotHolder052.Invoke(pnlAddress, Support.ResourceReader.ReadInt32(69256) <> 0)
                         End If
@@ -133,15 +133,15 @@ Partial Public Class frmInvoiceDetail
                         parts(Support.ResourceReader.ReadInt32(69288)) = line3
                         parts(Support.ResourceReader.ReadInt32(69292)) = Support.StringTable2.GetString(69588)
                         parts(Support.ResourceReader.ReadInt32(69296)) = line4
-                        Support.SlotHolder075.Invoke(txtAddress, Support.SharedHolder031.Execute(parts))
+                        Support.SlotHolder075.Invoke(_addressTextBox, Support.SharedHolder031.Execute(parts))
                         Support.SlotHolder052.Invoke(btnEdit, Support.ResourceReader.ReadInt32(69300) <> 0)
                         Support.SlotHolder052.Invoke(btnDelete, Support.ResourceReader.ReadInt32(69304) <> 0)
                     End If
                 End If
 
-                Support.SlotHolder075.Invoke(txtPhone, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53590))))
+                Support.SlotHolder075.Invoke(_telephoneTextBox, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53590))))
                 Support.SlotHolder075.Invoke(txtMobile, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53609))))
-                Support.SlotHolder075.Invoke(txtPartyName, Support.DayHolder.Execute("", Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(27406)))))
+                Support.SlotHolder075.Invoke(_customerNameTextBox, Support.DayHolder.Execute("", Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(27406)))))
                 Support.SlotHolder075.Invoke(txtAddressLine1, line1)
                 Support.SlotHolder075.Invoke(txtAddressLine2, line2)
                 Support.SlotHolder075.Invoke(txtAddressLine3, line3)

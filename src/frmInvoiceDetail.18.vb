@@ -16,20 +16,20 @@ Partial Public Class frmInvoiceDetail
         SaveDescription = ""
         ' This covers every column except the last five. Each tag loses its last character, so a
         ' tag "12.5 " adds "12.5;".
-        For i As Byte = 0 To dgvInvoiceList.Columns.Count - 6
-            If i = 4 And dgvInvoiceList.Columns.Count = 10 Then
+        For i As Byte = 0 To _dataGridView.Columns.Count - 6
+            If i = 4 And _dataGridView.Columns.Count = 10 Then
                 ' The fifth cell's tag is wrapped in parentheses, but only when the grid has
                 ' exactly ten columns.
-                SaveDescription = SaveDescription + "(" + Mid(dgvInvoiceList.Rows(0).Cells(i).Tag, 1, dgvInvoiceList.Rows(0).Cells(i).Tag.Length - 1) + ")" + ";"
-            ElseIf i = 5 And dgvInvoiceList.Columns.Count = 10 Then
+                SaveDescription = SaveDescription + "(" + Mid(_dataGridView.Rows(0).Cells(i).Tag, 1, _dataGridView.Rows(0).Cells(i).Tag.Length - 1) + ")" + ";"
+            ElseIf i = 5 And _dataGridView.Columns.Count = 10 Then
                 Try
-                    Dim TempDate As DateTime = Convert.ToDateTime(dgvInvoiceList.Rows(0).Cells(5).Tag)
+                    Dim TempDate As DateTime = Convert.ToDateTime(_dataGridView.Rows(0).Cells(5).Tag)
                     SaveDescription = SaveDescription + "(" + TempDate.ToString("dd-MMM-yyyy").Replace("-", " ") + ")" + ";"
                 Catch
                     SaveDescription = SaveDescription + ";"
                 End Try
             Else
-                SaveDescription = SaveDescription + Mid(dgvInvoiceList.Rows(0).Cells(i).Tag, 1, dgvInvoiceList.Rows(0).Cells(i).Tag.Length - 1) + ";"
+                SaveDescription = SaveDescription + Mid(_dataGridView.Rows(0).Cells(i).Tag, 1, _dataGridView.Rows(0).Cells(i).Tag.Length - 1) + ";"
             End If
         Next
     End Function
@@ -105,11 +105,11 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub HandleStatusChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If cbShowStatus.Checked Then
-            dgvInvoiceList.Columns(Resources.StatusColumn()).Visible = True
-            dgvInvoiceList.Columns(Resources.StatusDateColumn()).Visible = True
+            _dataGridView.Columns(Resources.StatusColumn()).Visible = True
+            _dataGridView.Columns(Resources.StatusDateColumn()).Visible = True
         Else
-            dgvInvoiceList.Columns(Resources.StatusColumn()).Visible = False
-            dgvInvoiceList.Columns(Resources.StatusDateColumn()).Visible = False
+            _dataGridView.Columns(Resources.StatusColumn()).Visible = False
+            _dataGridView.Columns(Resources.StatusDateColumn()).Visible = False
         End If
         RecalculateTotals()
     End Sub

@@ -98,7 +98,7 @@ Partial Class frmInvoiceDetail
             If c Then
                 Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71452) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtQty)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_quantityTextBox)))
             End If
         End If
     End Sub
@@ -128,7 +128,7 @@ Partial Class frmInvoiceDetail
             If c Then
                 Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71484) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtDiscount)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_discountTextBox)))
             End If
         End If
     End Sub
@@ -143,7 +143,7 @@ Partial Class frmInvoiceDetail
             If c Then
                 Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71500) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtTax)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_vatTextBox)))
             End If
         End If
     End Sub
@@ -197,11 +197,11 @@ Partial Class frmInvoiceDetail
         Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71556)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71560) <> 0)
-            c = Support.SlotHolder106.Run(Support.Holder045.Invoke(txtQuantity), "", Support.ConstantTable.ReadInt32(71564) <> 0) = Support.ConstantTable.ReadInt32(71568) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtQuantity)) = Support.ConstantTable.ReadInt32(71572)
-            If c Then Support.SlotHolder075.Invoke(txtQuantity, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71576)))
+            c = Support.SlotHolder106.Run(Support.Holder045.Invoke(_quantityTextBox), "", Support.ConstantTable.ReadInt32(71564) <> 0) = Support.ConstantTable.ReadInt32(71568) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(_quantityTextBox)) = Support.ConstantTable.ReadInt32(71572)
+            If c Then Support.SlotHolder075.Invoke(_quantityTextBox, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71576)))
             ' As with the item code, the rewrite follows the default, so an empty quantity that
             ' was defaulted is rewritten too before RecalculateTotals runs.
-            Support.SlotHolder075.Invoke(txtQuantity, Support.InstanceHolder048.Run(Support.SlotHolder037.Run(Support.Holder045.Invoke(txtQuantity))))
+            Support.SlotHolder075.Invoke(_quantityTextBox, Support.InstanceHolder048.Run(Support.SlotHolder037.Run(Support.Holder045.Invoke(_quantityTextBox))))
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71580)
             If c Then RecalculateTotals()
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))

@@ -1,8 +1,6 @@
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TxtSignMoney As System.Windows.Forms.TextBox
-    Friend WithEvents TxtCalDate As System.Windows.Forms.TextBox
 
     Private Sub HandleKeyDown2(sender As Object, e As KeyEventArgs)
         ' Each case is an offset from a base key code read from the constant table, so changing

@@ -35,7 +35,7 @@ Partial Public Class frmInvoiceDetail
         SalesHolder.Invoke(_cmbCustomer, holderSize)
         LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _cmbCustomer)
         MarginSettingHolder.Invoke(toolHolder, ResourceReader.ReadInt32(72696))
-        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(arvInvoice)), ResourceReader.ReadInt32(72700), toolHolder)
+        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(_viewerOne)), ResourceReader.ReadInt32(72700), toolHolder)
     End Sub
 
     ''' <summary>
@@ -57,7 +57,7 @@ Partial Public Class frmInvoiceDetail
         SalesHolder.Invoke(_modeComboBox, holderSize)
         LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _modeComboBox)
         MarginSettingHolder.Invoke(toolHolder, ResourceReader.ReadInt32(72728))
-        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(arvInvoice)), ResourceReader.ReadInt32(72732), toolHolder)
+        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(_viewerOne)), ResourceReader.ReadInt32(72732), toolHolder)
     End Sub
 
     ''' <summary>
@@ -78,16 +78,16 @@ Partial Public Class frmInvoiceDetail
         ' reordering the invoice types changes which types fall into 0, 1, 2 and 5.
         Select Case ReceiptHolder.Invoke(cmbInvoiceType) - ResourceReader.ReadInt32(72740)
             Case 0, 1, 2, 5
-                Holder029.Invoke(dtpPaymentDate, ResourceReader.ReadInt32(72744) <> 0)
+                Holder029.Invoke(_datePaidPicker, ResourceReader.ReadInt32(72744) <> 0)
                 Holder029.Invoke(cmbInvoiceStatus, ResourceReader.ReadInt32(72748) <> 0)
             Case Else
-                Holder029.Invoke(dtpPaymentDate, ResourceReader.ReadInt32(72752) <> 0)
+                Holder029.Invoke(_datePaidPicker, ResourceReader.ReadInt32(72752) <> 0)
                 Holder029.Invoke(cmbInvoiceStatus, ResourceReader.ReadInt32(72756) <> 0)
         End Select
 
         ' Each comparison is turned into 1 or 0 before it is matched against a stored value. And,
         ' unlike AndAlso, evaluates both sides every time.
-        matches = (If(ReceiptHolder.Invoke(cmbPaymentType) > ResourceReader.ReadInt32(72760), 1, 0) = ResourceReader.ReadInt32(72764)) And (If(ReceiptHolder.Invoke(cmbInvoiceType) < ResourceReader.ReadInt32(72768), 1, 0) = ResourceReader.ReadInt32(72772))
+        matches = (If(ReceiptHolder.Invoke(_paymentTypeComboBox) > ResourceReader.ReadInt32(72760), 1, 0) = ResourceReader.ReadInt32(72764)) And (If(ReceiptHolder.Invoke(cmbInvoiceType) < ResourceReader.ReadInt32(72768), 1, 0) = ResourceReader.ReadInt32(72772))
         If matches Then
             Holder029.Invoke(_cmbCustomer, ResourceReader.ReadInt32(72776) <> 0)
             Holder029.Invoke(_modeComboBox, ResourceReader.ReadInt32(72780) <> 0)

@@ -10,7 +10,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub UpdateInvoiceControls(sender As Object, e As EventArgs)
         ' Or does not short-circuit, so the payment method is read twice. txtCheckDetails is set
         ' only here, and no later pass changes it.
-        Dim condition As Boolean = ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72848) Or ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72852)
+        Dim condition As Boolean = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72848) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72852)
         If condition Then
             Holder029.Apply(txtCheckDetails, ResourceReader.ReadInt32(72856) <> 0)
         Else
@@ -19,7 +19,7 @@ Partial Public Class frmInvoiceDetail
 
         ' Each comparison becomes 1 or 0 before it is matched. And evaluates both sides, so
         ' txtRemainPayment is read even when the first test already fails.
-        condition = If(ReceiptHolder.Apply(cbPaymentMethod) > ResourceReader.ReadInt32(72864), 1, 0) = ResourceReader.ReadInt32(72868) And If(ReceiptHolder.Apply(txtRemainPayment) < ResourceReader.ReadInt32(72872), 1, 0) = ResourceReader.ReadInt32(72876)
+        condition = If(ReceiptHolder.Apply(_payMethodComboBox) > ResourceReader.ReadInt32(72864), 1, 0) = ResourceReader.ReadInt32(72868) And If(ReceiptHolder.Apply(txtRemainPayment) < ResourceReader.ReadInt32(72872), 1, 0) = ResourceReader.ReadInt32(72876)
         If condition Then
             Holder029.Apply(_cmbCustomer, ResourceReader.ReadInt32(72880) <> 0)
             Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72884) <> 0)
@@ -33,19 +33,19 @@ Partial Public Class frmInvoiceDetail
         ' This pass runs after the one above. When the payment method matches any value tested
         ' here or below, these writes to _reportButton and _modeComboBox replace the ones just
         ' made. Otherwise the earlier writes stand.
-        condition = ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72904) Or ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72908)
+        condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72904) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72908)
         If condition Then
             Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72912) <> 0)
             ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72916) <> 0)
             Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72920) <> 0)
         Else
-            condition = ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72924) Or ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72928)
+            condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72924) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72928)
             If condition Then
                 Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72932) <> 0)
                 ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72936) <> 0)
                 Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72940) <> 0)
             Else
-                condition = ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72944)
+                condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72944)
                 If condition Then
                     Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72948) <> 0)
                     ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72952) <> 0)
@@ -96,11 +96,11 @@ Partial Public Class frmInvoiceDetail
         If BatchHolder2.Apply(chkShowColumns) Then
             ' Both branches look up the same two columns by name and differ only in the value they
             ' set.
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(dgvItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(72992) <> 0)
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(dgvItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(72996) <> 0)
+            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(72992) <> 0)
+            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(72996) <> 0)
         Else
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(dgvItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(73000) <> 0)
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(dgvItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(73004) <> 0)
+            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(73000) <> 0)
+            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(73004) <> 0)
         End If
         ' Totals are recalculated after the column change in either branch.
         RecalculateTotals()
@@ -108,24 +108,24 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub ConfigureAutoComplete(sender As Object, e As EventArgs)
         ' Paired with the call at the end of the method, so both branches run between the two.
-        Holder114.Apply(txtSearch)
+        Holder114.Apply(_searchTextBox)
         If BoolConverter.Apply(chkSearchMode) Then
             ' CType to an enum accepts any integer without checking it against the defined
             ' members.
-            InstanceHolder059.Apply(txtSearch, CType(ResourceReader.ReadInt32(73008), AutoCompleteMode))
-            QuoteHolder2.Apply(txtSearch, CType(ResourceReader.ReadInt32(73012), AutoCompleteSource))
-            ' Each branch builds a new collection and fills it before passing it to txtSearch.
+            InstanceHolder059.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73008), AutoCompleteMode))
+            QuoteHolder2.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73012), AutoCompleteSource))
+            ' Each branch builds a new collection and fills it before passing it to _searchTextBox.
             Dim items As AutoCompleteStringCollection = SelfHolder126.Execute()
             LoadAutoCompleteItems(items)
-            InstanceHolder124.Apply(txtSearch, items)
+            InstanceHolder124.Apply(_searchTextBox, items)
         Else
-            InstanceHolder059.Apply(txtSearch, CType(ResourceReader.ReadInt32(73016), AutoCompleteMode))
-            QuoteHolder2.Apply(txtSearch, CType(ResourceReader.ReadInt32(73020), AutoCompleteSource))
+            InstanceHolder059.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73016), AutoCompleteMode))
+            QuoteHolder2.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73020), AutoCompleteSource))
             Dim otherItems As AutoCompleteStringCollection = SelfHolder126.Execute()
             LoadAutoCompleteItems(otherItems)
-            InstanceHolder124.Apply(txtSearch, otherItems)
+            InstanceHolder124.Apply(_searchTextBox, otherItems)
         End If
-        Holder043.Apply(txtSearch)
+        Holder043.Apply(_searchTextBox)
     End Sub
 
     Private Sub OnPrimaryKeyDown(sender As Object, e As KeyEventArgs)

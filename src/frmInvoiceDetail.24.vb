@@ -18,15 +18,15 @@ Partial Public Class frmInvoiceDetail
 
         ' VB's Or does not short-circuit, so all three checks run even when the text is empty.
         ' CheckAddProjectItem then receives "", and Val("") gives 0.
-        Dim result As Boolean = txtInvoiceNo.Text = "" Or GlobalHelper.CheckAddProjectItem(txtInvoiceNo.Text) Or Val(txtInvoiceNo.Text) = ResourceReader.ReadInt32(73120)
+        Dim result As Boolean = _invoiceIdTextBox.Text = "" Or GlobalHelper.CheckAddProjectItem(_invoiceIdTextBox.Text) Or Val(_invoiceIdTextBox.Text) = ResourceReader.ReadInt32(73120)
 
         If result Then
 
             Dim dialog As DialogResult = MessageBox.Show("Save changes to this record?", "Confirm", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             ' Focus only succeeds on a visible control, so the detail tab is selected before
             ' focusing the customer box.
-            tcInvoice.SelectedTab = tpDetail
-            Dim focused As Boolean = txtCustomer.Focus()
+            _invoiceTabs.SelectedTab = _dataTabItem
+            Dim focused As Boolean = _customerNameTextBox.Focus()
 
         Else
 
@@ -40,9 +40,9 @@ Partial Public Class frmInvoiceDetail
                     ' If any of these steps throws, the current tab stays as it was.
                     Dim TotalPage As New arCoverPage()
                     TotalPage.Run()
-                    ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73144)
-                    ARViewer1.Document = TotalPage.Document
-                    tcInvoice.SelectedTab = tpPreview
+                    _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73144)
+                    _viewerOne.Document = TotalPage.Document
+                    _invoiceTabs.SelectedTab = _printTabItem
 
                 Catch ex As Exception
                     ' This compares two Booleans. The result is true when the message prefix
@@ -75,8 +75,8 @@ Partial Public Class frmInvoiceDetail
         combo.Size = comboSize
         avobe.Control.Controls.Add(pnInvNo)
         avobe.Id = ResourceReader.ReadInt32(73196)
-        ARViewer1.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73200), avobe)
-        ARViewer1.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73204), New DataDynamics.ActiveReports.Toolbar.Separator())
+        _viewerOne.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73200), avobe)
+        _viewerOne.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73204), New DataDynamics.ActiveReports.Toolbar.Separator())
     End Sub
     Private Sub FilterQuantityKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Keys.Enter Then
@@ -100,15 +100,15 @@ Partial Public Class frmInvoiceDetail
         AppFlags.IsCurrency = ResourceReader.ReadInt32(73208)
         Dim TotalPage As New arCoverPage()
         TotalPage.Run()
-        ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73212)
-        ARViewer1.Document = TotalPage.Document
+        _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73212)
+        _viewerOne.Document = TotalPage.Document
     End Sub
     Private Sub PrintCoverPage(sender As Object, e As EventArgs)
         AppFlags.IsCurrency = ResourceReader.ReadInt32(73216)
         Dim TotalPage As New arCoverPage()
         TotalPage.Run()
-        ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73220)
-        ARViewer1.Document = TotalPage.Document
+        _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73220)
+        _viewerOne.Document = TotalPage.Document
     End Sub
 
     Private Sub OnCoverTypeChanged(sender As Object, e As EventArgs)
@@ -121,14 +121,14 @@ Partial Public Class frmInvoiceDetail
                 AppFlags.IsCurrency = ResourceReader.ReadInt32(73224)
                 Dim TotalPage As New arCoverPage()
                 TotalPage.Run()
-                ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73228)
-                ARViewer1.Document = TotalPage.Document
+                _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73228)
+                _viewerOne.Document = TotalPage.Document
             Case 1
                 AppFlags.IsCurrency = ResourceReader.ReadInt32(73232)
                 Dim TotalPage As New arCoverPage()
                 TotalPage.Run()
-                ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73236)
-                ARViewer1.Document = TotalPage.Document
+                _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73236)
+                _viewerOne.Document = TotalPage.Document
         End Select
     End Sub
 

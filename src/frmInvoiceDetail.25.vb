@@ -42,14 +42,14 @@ Partial Public Class frmInvoiceDetail
     Private Sub ConfirmAndSaveClick(sender As Object, e As EventArgs)
         ' When the selection matches the value read here, the handler returns before anything is
         ' marked.
-        If KestrelHolder.GetLimit(cboSelection) = ResourceReader.ReadInt32(73344) Then
+        If KestrelHolder.GetLimit(_dataGridView) = ResourceReader.ReadInt32(73344) Then
             Exit Sub
         ElseIf BoolConverter.Invoke(chkConfirm) Then
             ' Both branches mark the same entry with the same text; the confirm box only picks the
             ' flag.
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(cboSelection), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73348) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73348) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(cboSelection), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73352) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73352) <> 0)
         End If
     End Sub
 End Class

@@ -48,7 +48,7 @@ Partial Public Class frmInvoiceDetail
             Support.EditableFlagSetter.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73400) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73404) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73408) <> 0)
-            Dim dgv As DataGridViewX = dgvProductDetail
+            Dim dgv As DataGridViewX = _dataGridView
             ' The three product-grid columns are looked up by name. These keys must match the
             ' grid's column names in both branches.
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73412) <> 0)
@@ -83,7 +83,7 @@ Partial Public Class frmInvoiceDetail
             Support.EditableFlagSetter.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73468) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73472) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73476) <> 0)
-            Dim dgv As DataGridViewX = dgvProductDetail
+            Dim dgv As DataGridViewX = _dataGridView
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73480) <> 0)
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73484) <> 0)
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73488) <> 0)

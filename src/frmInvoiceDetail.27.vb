@@ -14,9 +14,9 @@ Partial Class frmInvoiceDetail
     End Sub
 
     Private Sub MoveSelectedRowUp(ByVal sender As Object, ByVal e As System.EventArgs)
-        If grdBrowsePrd.RowCount = 0 Then Exit Sub
+        If _dataGridView.RowCount = 0 Then Exit Sub
         Try
-            With grdBrowsePrd
+            With _dataGridView
                 Dim RowIndex As Integer = .SelectedCells(0).OwningRow.Index
                 If RowIndex = 0 Then Exit Sub
                 Dim CellIndex As Integer = .SelectedCells(0).OwningColumn.Index
@@ -34,9 +34,9 @@ Partial Class frmInvoiceDetail
     End Sub
 
     Private Sub MoveSelectedRowDown(ByVal sender As Object, ByVal e As System.EventArgs)
-        If grdBrowsePrd.RowCount = 0 Then Exit Sub
+        If _dataGridView.RowCount = 0 Then Exit Sub
         Try
-            With grdBrowsePrd
+            With _dataGridView
                 Dim RowIndex As Integer = .SelectedCells(0).OwningRow.Index
                 If RowIndex = .Rows.Count - 1 Then Exit Sub
                 Dim CellIndex As Integer = .SelectedCells(0).OwningColumn.Index
@@ -56,7 +56,7 @@ Partial Class frmInvoiceDetail
 
     Private Sub OnInvoiceTabChanged(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs)
         ' Any other tab index leaves both panels' visibility unchanged.
-        Select Case tbcInvoice.SelectedTabIndex
+        Select Case _invoiceTabs.SelectedTabIndex
             Case 0
                 pnlPayment.Visible = True : pnlFIscalStamp.Visible = True
             Case 1, 2

@@ -12,12 +12,10 @@ Partial Class frmInvoiceDetail
     Friend WithEvents AmountRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents DiscountCheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents DiscountLabel2 As System.Windows.Forms.Label
-    Friend WithEvents LineItemsGrid As DevComponents.DotNetBar.Controls.DataGridViewX
     Friend WithEvents PrintButton As System.Windows.Forms.Button
     Friend WithEvents TotalLabel5 As System.Windows.Forms.Label
     Friend WithEvents QuantityTextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
-    Friend WithEvents ReportViewer As DataDynamics.ActiveReports.Viewer.Viewer
     Friend WithEvents ItemsGroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents TaxLabel2 As System.Windows.Forms.Label
     Friend WithEvents NoteLabel As System.Windows.Forms.Label

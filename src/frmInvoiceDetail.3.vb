@@ -14,7 +14,7 @@ Partial Class frmInvoiceDetail
         Call InitializeInvoiceGrid()
         Call LoadInvoiceDetail3()
 
-        btnProduct.Visible = False
+        _searchProductButton.Visible = False
         tmrFocus.Enabled = True
         tmrSearch.Enabled = False
 
@@ -23,9 +23,9 @@ Partial Class frmInvoiceDetail
         Call LayoutSecondaryComboBox()
 
         Dim toolTip As ToolTip = New ToolTip()
-        toolTip.SetToolTip(btnSave, "")
-        toolTip.SetToolTip(btnPrint, "")
-        toolTip.SetToolTip(btnClose, "")
+        toolTip.SetToolTip(_saveButton, "")
+        toolTip.SetToolTip(_previewButton, "")
+        toolTip.SetToolTip(_closeButton, "")
 
         ' The flags pick the source grid: quotation export first, then cash filter, otherwise the
         ' invoice list. Each flag is reset once read, so a later open falls back to the invoice
@@ -37,7 +37,7 @@ Partial Class frmInvoiceDetail
                 If AppFlags.IsNewInvoice = True Then
                     btnNew.Enabled = False
                     btnNew.Visible = False
-                    btnProduct.Visible = True
+                    _searchProductButton.Visible = True
                     btnEdit.Visible = False
                     _cmbCustomer.BackColor = RecordStore.Defaults.DisabledBackColor
                 Else
@@ -68,8 +68,8 @@ Partial Class frmInvoiceDetail
             Me.Activate()
             DatabaseModule.IsExported = False
             btnEdit.Visible = False
-            dtpInvoiceDate.EditValue = dtpInvoiceDate.DateTime
-            dtpInvoiceDueDate.EditValue = dtpInvoiceDueDate.Text
+            _dateInvoicePicker.EditValue = _dateInvoicePicker.DateTime
+            _dateDuePicker.EditValue = _dateDuePicker.Text
         ElseIf DatabaseModule.IsFiltered Then
             _isAdding = False
             With My.Forms.frmCashToInvoice
@@ -87,13 +87,13 @@ Partial Class frmInvoiceDetail
         ' This is cleared after all the control changes above, so the form opens unmodified.
         AppFlags.IsModified = False
 
-        txtCashName.AutoCompleteMode = AutoCompleteMode.Suggest
-        txtCashName.AutoCompleteSource = AutoCompleteSource.CustomSource
+        _customerNameTextBox.AutoCompleteMode = AutoCompleteMode.Suggest
+        _customerNameTextBox.AutoCompleteSource = AutoCompleteSource.CustomSource
 
         Dim words As AutoCompleteStringCollection = New AutoCompleteStringCollection()
         ' chkCash is read once here, so its state at load picks the query.
         Call LoadAutoCompleteItems(words)
-        txtCashName.AutoCompleteCustomSource = words
+        _customerNameTextBox.AutoCompleteCustomSource = words
 
     End Sub
     Private Sub LoadAutoCompleteItems(ByVal items As AutoCompleteStringCollection)

@@ -19,12 +19,12 @@ Partial Public Class frmInvoiceDetail
             ' Every row overwrites the same controls, so only the last row returned stays on
             ' screen.
             While dr.Read
-                dteInvoiceDate.Text = dr(StringTable2.GetString(14163)).ToString()
+                _dateInvoicePicker.Text = dr(StringTable2.GetString(14163)).ToString()
                 ' EditValue replaces the text set just above; CDate throws on text that is not a
                 ' date, which skips the remaining fields and goes to the message box.
-                dteInvoiceDate.EditValue = CDate(dr(StringTable2.GetString(14184)).ToString())
-                txtCustomerName.Text = dr(StringTable2.GetString(32563)).ToString()
-                txtAddress.Text = dr(StringTable2.GetString(27406)).ToString()
+                _dateInvoicePicker.EditValue = CDate(dr(StringTable2.GetString(14184)).ToString())
+                _customerNameTextBox.Text = dr(StringTable2.GetString(32563)).ToString()
+                _addressTextBox.Text = dr(StringTable2.GetString(27406)).ToString()
             End While
             dr.Close()
             DatabaseModule.Command.Dispose()
@@ -68,18 +68,18 @@ Partial Public Class frmInvoiceDetail
 
         ' The second RemoveAt index counts positions after the first removal has shifted the
         ' items, so these two calls cannot be swapped without changing which buttons go.
-        arvInvoice.Toolbar.ToolStrip.Items.RemoveAt(ConstantTable.ReadInt32(64464))
-        arvInvoice.Toolbar.ToolStrip.Items.RemoveAt(ConstantTable.ReadInt32(64468))
+        _viewerOne.Toolbar.ToolStrip.Items.RemoveAt(ConstantTable.ReadInt32(64464))
+        _viewerOne.Toolbar.ToolStrip.Items.RemoveAt(ConstantTable.ReadInt32(64468))
 
         btnExportPdf = New System.Windows.Forms.ToolStripButton(StringTable2.GetString(84775))
-        arvInvoice.Toolbar.ToolStrip.Items.Add(btnExportPdf)
+        _viewerOne.Toolbar.ToolStrip.Items.Add(btnExportPdf)
         ' The icon is applied only when the resource exists, so a missing image leaves a text-only
         ' button.
         If DatabaseModule.MessageText.GetObject(StringTable2.GetString(84804)) IsNot Nothing Then btnExportPdf.Image = CType(DatabaseModule.MessageText.GetObject(StringTable2.GetString(84804)), Image)
         AddHandler btnExportPdf.Click, AddressOf OnExportPdfClicked
 
         btnExportFile = New System.Windows.Forms.ToolStripButton(StringTable2.GetString(84827))
-        arvInvoice.Toolbar.ToolStrip.Items.Add(btnExportFile)
+        _viewerOne.Toolbar.ToolStrip.Items.Add(btnExportFile)
         If DatabaseModule.MessageText.GetObject(StringTable2.GetString(84856)) IsNot Nothing Then btnExportFile.Image = CType(DatabaseModule.MessageText.GetObject(StringTable2.GetString(84856)), Image)
         If AppFlags.IsQuietMode = (ConstantTable.ReadInt32(64472) <> 0) Then
             btnExportFile.Enabled = ConstantTable.ReadInt32(64476) <> 0
@@ -90,18 +90,18 @@ Partial Public Class frmInvoiceDetail
 
         ' _reportButton must already be assigned before this method runs, because it is added and
         ' wired here without being created.
-        arvInvoice.Toolbar.ToolStrip.Items.Add(_reportButton)
+        _viewerOne.Toolbar.ToolStrip.Items.Add(_reportButton)
         If DatabaseModule.MessageText.GetObject(StringTable2.GetString(109935)) IsNot Nothing Then _reportButton.Image = CType(DatabaseModule.MessageText.GetObject(StringTable2.GetString(109935)), Image)
         AddHandler _reportButton.Click, AddressOf OnReportButtonClick
 
-        With arvInvoice
+        With _viewerOne
             .TableOfContents.Visible = ConstantTable.ReadInt32(64484) <> 0
         End With
     End Sub
 
     Private Sub OnReportButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Printing is skipped when the grid row count equals the configured value.
-        If grdDetail.RowCount = ConstantTable.ReadInt32(64488) Then Exit Sub
+        If _dataGridView.RowCount = ConstantTable.ReadInt32(64488) Then Exit Sub
         Try
             Dim result As DialogResult = ReportContext.ActiveDocument.PrintSetupForm.ShowDialog()
         Catch ex As Exception
@@ -113,7 +113,7 @@ Partial Public Class frmInvoiceDetail
         Dim sf As SaveFileDialog
         Dim pdfToExport As PdfExport
 
-        If grdDetail.RowCount = ConstantTable.ReadInt32(64500) Then Exit Sub
+        If _dataGridView.RowCount = ConstantTable.ReadInt32(64500) Then Exit Sub
         Try
             pdfToExport = New PdfExport
             sf = New SaveFileDialog
@@ -129,7 +129,7 @@ Partial Public Class frmInvoiceDetail
             If sf.ShowDialog() = DialogResult.OK Then
                 ' A cancelled dialog exports nothing; export and viewer-launch failures both land
                 ' in the same Catch.
-                pdfToExport.Export(arvInvoice.Document, sf.FileName)
+                pdfToExport.Export(_viewerOne.Document, sf.FileName)
                 Process.Start(sf.FileName)
             End If
         Catch ex As Exception

@@ -5,7 +5,6 @@ Partial Class frmInvoiceDetail
     Friend WithEvents IsTaxableCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents DetailsTabPanel As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents ViewerPanel As System.Windows.Forms.Panel
-    Friend WithEvents InvoiceViewer As DataDynamics.ActiveReports.Viewer.Viewer
     Friend WithEvents PreviewTab As DevComponents.DotNetBar.SuperTabItem
     Friend WithEvents SaveButton3 As System.Windows.Forms.Button
     Friend WithEvents DescriptionTextBox As System.Windows.Forms.TextBox

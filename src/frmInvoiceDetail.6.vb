@@ -6,13 +6,13 @@ Partial Public Class frmInvoiceDetail
     Inherits Form
 
     Private Sub LoadInvoiceDetail3()
-        txtSubTotal.Text = StringTable2.GetString(10638)
-        txtDiscountAmount.Text = StringTable2.GetString(10638)
-        txtTaxPercent.Text = StringTable2.GetString(12928)
-        txtTaxAmount.Text = StringTable2.GetString(10638)
+        _netTotalTextBox.Text = StringTable2.GetString(10638)
+        _discountTextBox.Text = StringTable2.GetString(10638)
+        _vatRateTextBox.Text = StringTable2.GetString(12928)
+        _vatTextBox.Text = StringTable2.GetString(10638)
         txtRoundOff.Text = StringTable2.GetString(10638)
-        txtGrandTotal.Text = StringTable2.GetString(10638)
-        txtGSTNo.Text = ""
+        _grandTotalTextBox.Text = StringTable2.GetString(10638)
+        _customerTaxIdTextBox.Text = ""
         txtPANNo.Text = ""
         txtBuyersOdrNo.Text = ""
         txtDispatchDocNo.Text = ""
@@ -21,7 +21,7 @@ Partial Public Class frmInvoiceDetail
         txtdispatchedThrough.Text = ""
         txtOtherReference.Text = ""
         LoadSettings()
-        txtInvoiceNo.Text = CStr(RecordStore.Product.NextInvoiceNo)
+        _invoiceIdTextBox.Text = CStr(RecordStore.Product.NextInvoiceNo)
         FillCombo(_comboBoxData, cbCustomers, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
         ' This runs after FillCombo because SelectedValue can only match an item that is already
         ' in the list.
@@ -71,16 +71,16 @@ Partial Public Class frmInvoiceDetail
         cbTransportMode.Tag = RecordStore.Product.DefaultTransportMode
         txtCode.Tag = txtCode.Text
         txtLedger.Tag = ResourceReader.ReadInt32(64544)
-        txtSalesPerson.Tag = ResourceReader.ReadInt32(64548)
+        _employeeNameTextBox.Tag = ResourceReader.ReadInt32(64548)
         txtBank.Tag = ResourceReader.ReadInt32(64552)
         txtBankAccountNo.Text = RecordStore.Product.DefaultBankAccountNo
         txtTermsOfDelivery.Text = RecordStore.Product.DefaultTermsOfDelivery
         ' In VB a Nothing default compares equal to "", so it goes to the Else branch and the box
         ' is cleared.
         If RecordStore.Product.DefaultNotes <> "" Then
-            txtNotes.Text = "" & RecordStore.Product.DefaultNotes
+            _remarkTextBox.Text = "" & RecordStore.Product.DefaultNotes
         Else
-            txtNotes.Text = ""
+            _remarkTextBox.Text = ""
         End If
         If RecordStore.Product.DefaultDeclaration <> "" Then
             txtDeclaration.Text = "" & RecordStore.Product.DefaultDeclaration
@@ -88,9 +88,9 @@ Partial Public Class frmInvoiceDetail
             txtDeclaration.Text = ""
         End If
         If RecordStore.Product.DefaultTerms <> "" Then
-            txtTermsAndConditions.Text = "" & RecordStore.Product.DefaultTerms
+            _conditionTextBox.Text = "" & RecordStore.Product.DefaultTerms
         Else
-            txtTermsAndConditions.Text = ""
+            _conditionTextBox.Text = ""
         End If
         If RecordStore.Product.DefaultFooter <> "" Then
             txtFooter.Text = RecordStore.Product.DefaultFooter
@@ -105,10 +105,10 @@ Partial Public Class frmInvoiceDetail
         End With
         ' The due date counts from today, not from the invoice date. For example, 30 credit days
         ' gives today plus 30.
-        dtpDueDate.Value = Today.AddDays(RecordStore.Product.DefaultCreditDays)
+        _dateDuePicker.Value = Today.AddDays(RecordStore.Product.DefaultCreditDays)
         ' This must follow the line above, because it reads the due date back from the control's
         ' text. CDate parses that text using the current culture.
-        lblDueDays.Text = StringDateHelpers.FormatDayDifference(CDate(dtpInvoiceDate.Text), CDate(dtpDueDate.Text))
+        lblDueDays.Text = StringDateHelpers.FormatDayDifference(CDate(_dateInvoicePicker.Text), CDate(_dateDuePicker.Text))
         txtBank.Text = GetRecordText(RecordStore.Product.DefaultBankId)
         ' The visible text and the Tag are set together so the bank name and id stay in step.
         txtBank.Tag = RecordStore.Product.DefaultBankId

@@ -38,15 +38,15 @@ Partial Public Class frmInvoiceDetail
             DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
             I_dtbData = DatabaseModule.DataSet.Tables(0)
 
-            txtInvoiceNumber.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(17092))
-            txtInvoiceNumber.Tag = txtInvoiceNumber.Text
+            _invoiceIdTextBox.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(17092))
+            _invoiceIdTextBox.Tag = _invoiceIdTextBox.Text
 
             If DatabaseModule.IsFiltered Then
-                txtCustomerName.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(14163))
-                txtCustomerName.Tag = CDbl(I_dtbData.Rows(0)(StringTable2.GetString(17111)))
+                _customerNameTextBox.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(14163))
+                _customerNameTextBox.Tag = CDbl(I_dtbData.Rows(0)(StringTable2.GetString(17111)))
             Else
-                txtCustomerName.Text = ""
-                txtCustomerName.Tag = CDbl(I_dtbData.Rows(0)(StringTable2.GetString(17111)))
+                _customerNameTextBox.Text = ""
+                _customerNameTextBox.Tag = CDbl(I_dtbData.Rows(0)(StringTable2.GetString(17111)))
             End If
 
             ' The bill-to text gets the extra column only when that column is non-empty. Which
@@ -54,12 +54,12 @@ Partial Public Class frmInvoiceDetail
             ' ship-to block.
             If ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(32635))) <> "" Then
                 If I_dtbData.Rows(0)(StringTable2.GetString(32635)) = StringTable2.GetString(87779) Or I_dtbData.Rows(0)(StringTable2.GetString(32635)) = StringTable2.GetString(87804) Or CBool(I_dtbData.Rows(0)(StringTable2.GetString(53558))) Then
-                    txtBillToAddress.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(27406)) & StringTable2.GetString(344) & I_dtbData.Rows(0)(StringTable2.GetString(32635)) & StringTable2.GetString(24774)
+                    _addressTextBox.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(27406)) & StringTable2.GetString(344) & I_dtbData.Rows(0)(StringTable2.GetString(32635)) & StringTable2.GetString(24774)
                 Else
-                    txtBillToAddress.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(27406)) & StringTable2.GetString(87827) & I_dtbData.Rows(0)(StringTable2.GetString(32635)) & StringTable2.GetString(24774)
+                    _addressTextBox.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(27406)) & StringTable2.GetString(87827) & I_dtbData.Rows(0)(StringTable2.GetString(32635)) & StringTable2.GetString(24774)
                 End If
             Else
-                txtBillToAddress.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(27406))
+                _addressTextBox.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(27406))
             End If
 
             txtAttention.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(32563))
@@ -71,13 +71,13 @@ Partial Public Class frmInvoiceDetail
             I_strD = ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(53512)))
             I_strC = ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(53573)))
 
-            txtBillToZip.Text = I_strC
+            _postCodeTextBox.Text = I_strC
             txtCompanyName.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(27406))
             txtShipAddress1.Text = I_strA
             txtShipAddress2.Text = I_strB
             txtShipAddress3.Text = I_strD
-            txtShipZip.Text = I_strC
-            txtPhone.Text = ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(53590)))
+            _customerPostCodeTextBox.Text = I_strC
+            _telephoneTextBox.Text = ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(53590)))
 
             ' When this flag is set, blank second and third lines are skipped so no empty
             ' separators appear. A zero in the format column picks one separator set and checks
@@ -86,61 +86,61 @@ Partial Public Class frmInvoiceDetail
             If CBool(I_dtbData.Rows(0)(StringTable2.GetString(53558))) Then
                 If CDbl(I_dtbData.Rows(0)(StringTable2.GetString(87840))) = 0 Then
                     If I_strB <> "" And I_strD <> "" Then
-                        txtShipToAddress.Text = I_strA & StringTable2.GetString(69574) & I_strB & StringTable2.GetString(69581) & I_strD & StringTable2.GetString(69588) & I_strC
+                        _customerAddressTextBox.Text = I_strA & StringTable2.GetString(69574) & I_strB & StringTable2.GetString(69581) & I_strD & StringTable2.GetString(69588) & I_strC
                     ElseIf I_strB <> "" And I_strD = "" Then
-                        txtShipToAddress.Text = I_strA & StringTable2.GetString(69574) & I_strB & StringTable2.GetString(69588) & I_strC
+                        _customerAddressTextBox.Text = I_strA & StringTable2.GetString(69574) & I_strB & StringTable2.GetString(69588) & I_strC
                     ElseIf I_strB = "" And I_strD <> "" Then
-                        txtShipToAddress.Text = I_strA & StringTable2.GetString(69581) & I_strD & StringTable2.GetString(69588) & I_strC
+                        _customerAddressTextBox.Text = I_strA & StringTable2.GetString(69581) & I_strD & StringTable2.GetString(69588) & I_strC
                     Else
-                        txtShipToAddress.Text = I_strA
+                        _customerAddressTextBox.Text = I_strA
                     End If
                     chkShipFormat.Checked = True
                 Else
                     If I_strB <> "" And I_strD <> "" Then
-                        txtShipToAddress.Text = I_strA & StringTable2.GetString(69591) & I_strB & StringTable2.GetString(69588) & I_strD & StringTable2.GetString(69588) & I_strC
+                        _customerAddressTextBox.Text = I_strA & StringTable2.GetString(69591) & I_strB & StringTable2.GetString(69588) & I_strD & StringTable2.GetString(69588) & I_strC
                     ElseIf I_strB <> "" And I_strD = "" Then
-                        txtShipToAddress.Text = I_strA & StringTable2.GetString(69591) & I_strB & StringTable2.GetString(69588) & I_strC
+                        _customerAddressTextBox.Text = I_strA & StringTable2.GetString(69591) & I_strB & StringTable2.GetString(69588) & I_strC
                     ElseIf I_strB = "" And I_strD <> "" Then
-                        txtShipToAddress.Text = I_strA & StringTable2.GetString(69588) & I_strD & StringTable2.GetString(69588) & I_strC
+                        _customerAddressTextBox.Text = I_strA & StringTable2.GetString(69588) & I_strD & StringTable2.GetString(69588) & I_strC
                     Else
-                        txtShipToAddress.Text = I_strA
+                        _customerAddressTextBox.Text = I_strA
                     End If
                     chkShipFormat.Checked = False
                 End If
                 chkShipTo.Checked = True
                 chkPrintShipTo.Checked = True
             Else
-                txtShipToAddress.Text = I_strA & StringTable2.GetString(69588) & I_strB & StringTable2.GetString(69588) & I_strD & StringTable2.GetString(69588) & I_strC
+                _customerAddressTextBox.Text = I_strA & StringTable2.GetString(69588) & I_strB & StringTable2.GetString(69588) & I_strD & StringTable2.GetString(69588) & I_strC
                 chkShipTo.Checked = False
                 chkPrintShipTo.Checked = False
             End If
 
-            txtShipPhone.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(53590))
-            txtFax.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(53609))
+            _customerPhoneTextBox.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(53590))
+            _facsimileTextBox.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(53609))
 
             ' With dated invoices off, all three pickers are set to today and txtTermDays is left
             ' as it was. The ship date is loaded only when the shipped flag is set; otherwise the
             ' picker keeps its previous value.
             If AppFlags.UseInvoiceDates Then
-                dtpInvoiceDate.Value = CDate(I_dtbData.Rows(0)(StringTable2.GetString(17178)))
-                dtpDueDate.Value = CDate(I_dtbData.Rows(0)(StringTable2.GetString(27452)))
+                _dateInvoicePicker.Value = CDate(I_dtbData.Rows(0)(StringTable2.GetString(17178)))
+                _dateDuePicker.Value = CDate(I_dtbData.Rows(0)(StringTable2.GetString(27452)))
                 If CBool(I_dtbData.Rows(0)(StringTable2.GetString(55459))) Then dtpShipDate.Value = CDate(I_dtbData.Rows(0)(StringTable2.GetString(85210)))
-                txtTermDays.Text = StringDateHelpers.FormatDayDifference(dtpInvoiceDate.Value, dtpDueDate.Value)
+                txtTermDays.Text = StringDateHelpers.FormatDayDifference(_dateInvoicePicker.Value, _dateDuePicker.Value)
             Else
-                dtpInvoiceDate.Value = Now.Date
-                dtpDueDate.Value = Now.Date
+                _dateInvoicePicker.Value = Now.Date
+                _dateDuePicker.Value = Now.Date
                 dtpShipDate.Value = Now.Date
             End If
 
             txtPONumber.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(113442))
-            txtReference.Text = I_dtbData.Rows(0)(StringTable2.GetString(11681))
-            txtReference.Tag = I_dtbData.Rows(0)(StringTable2.GetString(55438))
+            _referenceDocTextBox.Text = I_dtbData.Rows(0)(StringTable2.GetString(11681))
+            _referenceDocTextBox.Tag = I_dtbData.Rows(0)(StringTable2.GetString(55438))
 
             ' Status is stored zero-based. Invoice type, sales rep and ship via are stored
             ' one-based, so a stored 1 selects index 0.
             cmbStatus.SelectedIndex = CInt(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(17312))))
             cmbInvoiceType.SelectedIndex = CInt(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(17339))) - 1)
-            txtNotes.Text = "" & ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(55275)))
+            _remarkTextBox.Text = "" & ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(55275)))
 
             If DatabaseModule.IsFiltered Then
                 cmbSalesRep.SelectedIndex = CInt(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(87936))) - 1)
@@ -154,11 +154,11 @@ Partial Public Class frmInvoiceDetail
             ' This falls back to the combo's current text, so it must run after the sales rep
             ' selection above.
             If ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(113467))) <> "" Then
-                txtSalesRep.Text = ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(113467)))
+                _employeeNameTextBox.Text = ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(113467)))
             Else
-                txtSalesRep.Text = cmbSalesRep.Text
+                _employeeNameTextBox.Text = cmbSalesRep.Text
             End If
-            txtSalesRep.Tag = txtSalesRep.Text
+            _employeeNameTextBox.Tag = _employeeNameTextBox.Text
 
             If CBool(I_dtbData.Rows(0)(StringTable2.GetString(113490))) Then
                 chkCommission.Checked = True
@@ -201,9 +201,9 @@ Partial Public Class frmInvoiceDetail
             End If
 
             If CBool(I_dtbData.Rows(0)(StringTable2.GetString(17289))) Then
-                chkPaid.Checked = True
+                _paidStatusCheckBox.Checked = True
             Else
-                chkPaid.Checked = False
+                _paidStatusCheckBox.Checked = False
             End If
 
             If CBool(I_dtbData.Rows(0)(StringTable2.GetString(17249))) Then
@@ -239,10 +239,10 @@ Partial Public Class frmInvoiceDetail
             ' This flag also shows or hides the cost column in the grid.
             If CBool(I_dtbData.Rows(0)(StringTable2.GetString(113556))) Then
                 chkShowCost.Checked = True
-                dgvDetail.Columns(StringTable2.GetString(113577)).Visible = True
+                _dataGridView.Columns(StringTable2.GetString(113577)).Visible = True
             Else
                 chkShowCost.Checked = False
-                dgvDetail.Columns(StringTable2.GetString(113577)).Visible = False
+                _dataGridView.Columns(StringTable2.GetString(113577)).Visible = False
             End If
 
             If CBool(I_dtbData.Rows(0)(StringTable2.GetString(113596))) Then
@@ -304,7 +304,7 @@ Partial Public Class frmInvoiceDetail
                     chkRoundTotals.Checked = False
                 End If
 
-                txtTaxNumber.Text = "" & ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(113685)))
+                _customerTaxIdTextBox.Text = "" & ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(113685)))
             Else
                 _cmbCustomer.SelectedIndex = -1
             End If
@@ -313,11 +313,11 @@ Partial Public Class frmInvoiceDetail
             ' before the grid fill, because it decides whether cell 13 is written.
             If CBool(I_dtbData.Rows(0)(StringTable2.GetString(113704))) Then
                 chkDiscount.Checked = True
-                txtSubTotal.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(32664))), StringTable2.GetString(10638))
-                txtDiscount.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(113717))), StringTable2.GetString(10638))
-                txtTax.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(113744))), StringTable2.GetString(10638))
+                _netTotalTextBox.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(32664))), StringTable2.GetString(10638))
+                _discountTextBox.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(113717))), StringTable2.GetString(10638))
+                _vatTextBox.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(113744))), StringTable2.GetString(10638))
                 txtFreight.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(32714))), StringTable2.GetString(10638))
-                txtTotal.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(27584))), StringTable2.GetString(10638))
+                _grandTotalTextBox.Text = Format(CDbl(I_dtbData.Rows(0)(StringTable2.GetString(27584))), StringTable2.GetString(10638))
             Else
                 chkDiscount.Checked = False
             End If
@@ -343,7 +343,7 @@ Partial Public Class frmInvoiceDetail
             End Try
 
             ' Clearing first keeps a reload from appending to rows already in the grid.
-            dgvDetail.Rows.Clear()
+            _dataGridView.Rows.Clear()
 
             I_rstDetail = DatabaseModule.Table.CreateDataReader()
             I_lngCtr = 0
@@ -351,10 +351,10 @@ Partial Public Class frmInvoiceDetail
             If I_rstDetail.HasRows Then
                 ' All rows are added in one call, then filled in order by I_lngCtr. The reader
                 ' walks the same table, so the row count and the number of reads match.
-                dgvDetail.Rows.Add(DatabaseModule.Table.Rows.Count)
+                _dataGridView.Rows.Add(DatabaseModule.Table.Rows.Count)
 
                 While I_rstDetail.Read()
-                    With dgvDetail
+                    With _dataGridView
                         .Rows(I_lngCtr).Cells(0).Value = I_rstDetail(StringTable2.GetString(8966))
                         .Rows(I_lngCtr).Cells(1).Value = ConvertNulltoEmptyString(I_rstDetail(StringTable2.GetString(8985)))
                         .Rows(I_lngCtr).Cells(2).Value = ConvertNulltoEmptyString(I_rstDetail(StringTable2.GetString(9004)))

@@ -4,7 +4,7 @@ Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
     Private Sub InitializeInvoiceGrid()
-        With dgList
+        With _dataGridView
             ' With no placeholder new row, rows come only from code and Rows.Count equals the real
             ' line count.
             .AllowUserToAddRows = False
@@ -53,7 +53,7 @@ Partial Class frmInvoiceDetail
         ' Columns are added before their Names are set. Lookups by name, as in the option-box
         ' block below, work only after the With blocks have run. The array order fixes the display
         ' order, and hidden columns still take a slot in it.
-        dgList.Columns.AddRange(New DataGridViewColumn() {colNo, colRef, colDesc, colNarration, colMRP, colPrice, ccbTaxCode, colqty, _
+        _dataGridView.Columns.AddRange(New DataGridViewColumn() {colNo, colRef, colDesc, colNarration, colMRP, colPrice, ccbTaxCode, colqty, _
                       colPcs, colDiscPer, colDelete, colDoc, colTaxPercentage, colTaxAmount, colAmount, colHsnCode, colIsFreeItem, colHsnSelect})
 
         With colNo
@@ -226,13 +226,13 @@ Partial Class frmInvoiceDetail
         ' This runs last so it overrides any visibility set above. It is read once, at setup, and
         ' switches MRP, Price and Disc% as a group.
         If chkShowOriginalQty.Checked Then
-            With dgList
+            With _dataGridView
                 .Columns("MRP").Visible = True
                 .Columns("Price").Visible = True
                 .Columns("DiscPer").Visible = True
             End With
         Else
-            With dgList
+            With _dataGridView
                 .Columns("MRP").Visible = False
                 .Columns("Price").Visible = False
                 .Columns("DiscPer").Visible = False

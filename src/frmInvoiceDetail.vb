@@ -86,8 +86,8 @@ Partial Public Class frmInvoiceDetail
     Friend WithEvents _labelFifteen As System.Windows.Forms.Label
     Friend WithEvents _labelEleven As System.Windows.Forms.Label
     Friend WithEvents _labelTen As System.Windows.Forms.Label
-    Friend WithEvents _dateDuePicker As System.Windows.Forms.DateTimePicker
-    Friend WithEvents _dateInvoicePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents _dateDuePicker As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _dateInvoicePicker As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _labelThree As System.Windows.Forms.Label
     Friend WithEvents _bankBranchTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelTwentyNine As System.Windows.Forms.Label
