@@ -138,11 +138,69 @@ Partial Class frmInvoiceDetail
     Friend WithEvents txtdispatchedThrough As System.Windows.Forms.TextBox
     Friend WithEvents cmbBillType As System.Windows.Forms.ComboBox
     Friend WithEvents FCP As System.Windows.Forms.CheckBox
+    Friend WithEvents txtCountry As System.Windows.Forms.TextBox
+    Friend WithEvents chkFullAddress As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowBuyerAndNet As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPipeSeparator As System.Windows.Forms.CheckBox
+    Friend WithEvents txtShipVia As System.Windows.Forms.TextBox
+    Friend WithEvents cboCivility As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCompany As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCopy As System.Windows.Forms.ComboBox
+    Friend WithEvents chkCustomLogo As System.Windows.Forms.CheckBox
+    Friend WithEvents chkIsCreditNote As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowCashier As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowCustomer As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowDeliveryDate As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowNameCopy As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowPaymentDate As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowSerial As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowTaxId As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowTime As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTaxReceipt As System.Windows.Forms.CheckBox
+    Friend WithEvents CurrencyDigits As System.Windows.Forms.ComboBox
+    Friend WithEvents dtpTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents optStoredTax As System.Windows.Forms.RadioButton
+    Friend WithEvents txtAdditionsValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtAmountInWords As System.Windows.Forms.TextBox
+    Friend WithEvents txtAmountPaid As System.Windows.Forms.TextBox
+    Friend WithEvents txtBranchAddress As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompanyInfo As System.Windows.Forms.TextBox
+    Friend WithEvents txtConcept As System.Windows.Forms.TextBox
+    Friend WithEvents txtConceptDetail As System.Windows.Forms.TextBox
+    Friend WithEvents txtControlNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtCustomerBranch As System.Windows.Forms.TextBox
+    Friend WithEvents txtEmptyValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtLoadingPlace As System.Windows.Forms.TextBox
+    Friend WithEvents txtMainAddress As System.Windows.Forms.TextBox
+    Friend WithEvents txtOtherDeduction As System.Windows.Forms.TextBox
+    Friend WithEvents txtOtherTaxAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtPayer As System.Windows.Forms.TextBox
+    Friend WithEvents txtPayerId As System.Windows.Forms.TextBox
+    Friend WithEvents txtPaymentDetails As System.Windows.Forms.TextBox
+    Friend WithEvents txtProfession As System.Windows.Forms.TextBox
+    Friend WithEvents txtPurpose As System.Windows.Forms.TextBox
+    Friend WithEvents txtRectified As System.Windows.Forms.TextBox
+    Friend WithEvents txtReference2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtRemark2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSellerCode As System.Windows.Forms.TextBox
+    Friend WithEvents txtSeriesCode As System.Windows.Forms.TextBox
+    Friend WithEvents txtStampDuty As System.Windows.Forms.TextBox
+    Friend WithEvents txtTaxOffice As System.Windows.Forms.TextBox
+    Friend WithEvents txtTradeName As System.Windows.Forms.TextBox
+    Friend WithEvents txtVatLabel As System.Windows.Forms.TextBox
+    Friend WithEvents txtVatLabelAlt As System.Windows.Forms.TextBox
+    Friend WithEvents txtVehicle As System.Windows.Forms.TextBox
+    Friend WithEvents txtWarehouseName As System.Windows.Forms.TextBox
+    Friend WithEvents txtWithholdingAmount As System.Windows.Forms.TextBox
+    Friend WithEvents UseLocalLayout As System.Windows.Forms.CheckBox
     Friend WithEvents col_Qty As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_UnitPrice As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_GrossValue As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_TariffValuePercent As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_TariffValue As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    ''' <summary>Whether a receipt's lines run out of the page; the receipts read it.</summary>
+    Friend blnOutofPage As Boolean
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
@@ -409,6 +467,61 @@ Partial Class frmInvoiceDetail
         Me.txtdispatchedThrough = New System.Windows.Forms.TextBox()
         Me.cmbBillType = New System.Windows.Forms.ComboBox()
         Me.FCP = New System.Windows.Forms.CheckBox()
+        Me.txtCountry = New System.Windows.Forms.TextBox()
+        Me.chkFullAddress = New System.Windows.Forms.CheckBox()
+        Me.chkShowBuyerAndNet = New System.Windows.Forms.CheckBox()
+        Me.chkPipeSeparator = New System.Windows.Forms.CheckBox()
+        Me.txtShipVia = New System.Windows.Forms.TextBox()
+        Me.cboCivility = New System.Windows.Forms.ComboBox()
+        Me.cboCompany = New System.Windows.Forms.ComboBox()
+        Me.cboCopy = New System.Windows.Forms.ComboBox()
+        Me.chkCustomLogo = New System.Windows.Forms.CheckBox()
+        Me.chkIsCreditNote = New System.Windows.Forms.CheckBox()
+        Me.chkShowCashier = New System.Windows.Forms.CheckBox()
+        Me.chkShowCustomer = New System.Windows.Forms.CheckBox()
+        Me.chkShowDeliveryDate = New System.Windows.Forms.CheckBox()
+        Me.chkShowNameCopy = New System.Windows.Forms.CheckBox()
+        Me.chkShowPaymentDate = New System.Windows.Forms.CheckBox()
+        Me.chkShowSerial = New System.Windows.Forms.CheckBox()
+        Me.chkShowTaxId = New System.Windows.Forms.CheckBox()
+        Me.chkShowTime = New System.Windows.Forms.CheckBox()
+        Me.chkTaxReceipt = New System.Windows.Forms.CheckBox()
+        Me.CurrencyDigits = New System.Windows.Forms.ComboBox()
+        Me.dtpTime = New System.Windows.Forms.DateTimePicker()
+        Me.optStoredTax = New System.Windows.Forms.RadioButton()
+        Me.txtAdditionsValue = New System.Windows.Forms.TextBox()
+        Me.txtAmountInWords = New System.Windows.Forms.TextBox()
+        Me.txtAmountPaid = New System.Windows.Forms.TextBox()
+        Me.txtBranchAddress = New System.Windows.Forms.TextBox()
+        Me.txtCompanyInfo = New System.Windows.Forms.TextBox()
+        Me.txtConcept = New System.Windows.Forms.TextBox()
+        Me.txtConceptDetail = New System.Windows.Forms.TextBox()
+        Me.txtControlNo = New System.Windows.Forms.TextBox()
+        Me.txtCustomerBranch = New System.Windows.Forms.TextBox()
+        Me.txtEmptyValue = New System.Windows.Forms.TextBox()
+        Me.txtLoadingPlace = New System.Windows.Forms.TextBox()
+        Me.txtMainAddress = New System.Windows.Forms.TextBox()
+        Me.txtOtherDeduction = New System.Windows.Forms.TextBox()
+        Me.txtOtherTaxAmount = New System.Windows.Forms.TextBox()
+        Me.txtPayer = New System.Windows.Forms.TextBox()
+        Me.txtPayerId = New System.Windows.Forms.TextBox()
+        Me.txtPaymentDetails = New System.Windows.Forms.TextBox()
+        Me.txtProfession = New System.Windows.Forms.TextBox()
+        Me.txtPurpose = New System.Windows.Forms.TextBox()
+        Me.txtRectified = New System.Windows.Forms.TextBox()
+        Me.txtReference2 = New System.Windows.Forms.TextBox()
+        Me.txtRemark2 = New System.Windows.Forms.TextBox()
+        Me.txtSellerCode = New System.Windows.Forms.TextBox()
+        Me.txtSeriesCode = New System.Windows.Forms.TextBox()
+        Me.txtStampDuty = New System.Windows.Forms.TextBox()
+        Me.txtTaxOffice = New System.Windows.Forms.TextBox()
+        Me.txtTradeName = New System.Windows.Forms.TextBox()
+        Me.txtVatLabel = New System.Windows.Forms.TextBox()
+        Me.txtVatLabelAlt = New System.Windows.Forms.TextBox()
+        Me.txtVehicle = New System.Windows.Forms.TextBox()
+        Me.txtWarehouseName = New System.Windows.Forms.TextBox()
+        Me.txtWithholdingAmount = New System.Windows.Forms.TextBox()
+        Me.UseLocalLayout = New System.Windows.Forms.CheckBox()
         Me.col_Qty = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.col_UnitPrice = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.col_GrossValue = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -785,6 +898,61 @@ Partial Class frmInvoiceDetail
         Me.LayoutPanel.Controls.Add(Me.txtdispatchedThrough)
         Me.LayoutPanel.Controls.Add(Me.cmbBillType)
         Me.LayoutPanel.Controls.Add(Me.FCP)
+        Me.LayoutPanel.Controls.Add(Me.txtCountry)
+        Me.LayoutPanel.Controls.Add(Me.chkFullAddress)
+        Me.LayoutPanel.Controls.Add(Me.chkShowBuyerAndNet)
+        Me.LayoutPanel.Controls.Add(Me.chkPipeSeparator)
+        Me.LayoutPanel.Controls.Add(Me.txtShipVia)
+        Me.LayoutPanel.Controls.Add(Me.cboCivility)
+        Me.LayoutPanel.Controls.Add(Me.cboCompany)
+        Me.LayoutPanel.Controls.Add(Me.cboCopy)
+        Me.LayoutPanel.Controls.Add(Me.chkCustomLogo)
+        Me.LayoutPanel.Controls.Add(Me.chkIsCreditNote)
+        Me.LayoutPanel.Controls.Add(Me.chkShowCashier)
+        Me.LayoutPanel.Controls.Add(Me.chkShowCustomer)
+        Me.LayoutPanel.Controls.Add(Me.chkShowDeliveryDate)
+        Me.LayoutPanel.Controls.Add(Me.chkShowNameCopy)
+        Me.LayoutPanel.Controls.Add(Me.chkShowPaymentDate)
+        Me.LayoutPanel.Controls.Add(Me.chkShowSerial)
+        Me.LayoutPanel.Controls.Add(Me.chkShowTaxId)
+        Me.LayoutPanel.Controls.Add(Me.chkShowTime)
+        Me.LayoutPanel.Controls.Add(Me.chkTaxReceipt)
+        Me.LayoutPanel.Controls.Add(Me.CurrencyDigits)
+        Me.LayoutPanel.Controls.Add(Me.dtpTime)
+        Me.LayoutPanel.Controls.Add(Me.optStoredTax)
+        Me.LayoutPanel.Controls.Add(Me.txtAdditionsValue)
+        Me.LayoutPanel.Controls.Add(Me.txtAmountInWords)
+        Me.LayoutPanel.Controls.Add(Me.txtAmountPaid)
+        Me.LayoutPanel.Controls.Add(Me.txtBranchAddress)
+        Me.LayoutPanel.Controls.Add(Me.txtCompanyInfo)
+        Me.LayoutPanel.Controls.Add(Me.txtConcept)
+        Me.LayoutPanel.Controls.Add(Me.txtConceptDetail)
+        Me.LayoutPanel.Controls.Add(Me.txtControlNo)
+        Me.LayoutPanel.Controls.Add(Me.txtCustomerBranch)
+        Me.LayoutPanel.Controls.Add(Me.txtEmptyValue)
+        Me.LayoutPanel.Controls.Add(Me.txtLoadingPlace)
+        Me.LayoutPanel.Controls.Add(Me.txtMainAddress)
+        Me.LayoutPanel.Controls.Add(Me.txtOtherDeduction)
+        Me.LayoutPanel.Controls.Add(Me.txtOtherTaxAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtPayer)
+        Me.LayoutPanel.Controls.Add(Me.txtPayerId)
+        Me.LayoutPanel.Controls.Add(Me.txtPaymentDetails)
+        Me.LayoutPanel.Controls.Add(Me.txtProfession)
+        Me.LayoutPanel.Controls.Add(Me.txtPurpose)
+        Me.LayoutPanel.Controls.Add(Me.txtRectified)
+        Me.LayoutPanel.Controls.Add(Me.txtReference2)
+        Me.LayoutPanel.Controls.Add(Me.txtRemark2)
+        Me.LayoutPanel.Controls.Add(Me.txtSellerCode)
+        Me.LayoutPanel.Controls.Add(Me.txtSeriesCode)
+        Me.LayoutPanel.Controls.Add(Me.txtStampDuty)
+        Me.LayoutPanel.Controls.Add(Me.txtTaxOffice)
+        Me.LayoutPanel.Controls.Add(Me.txtTradeName)
+        Me.LayoutPanel.Controls.Add(Me.txtVatLabel)
+        Me.LayoutPanel.Controls.Add(Me.txtVatLabelAlt)
+        Me.LayoutPanel.Controls.Add(Me.txtVehicle)
+        Me.LayoutPanel.Controls.Add(Me.txtWarehouseName)
+        Me.LayoutPanel.Controls.Add(Me.txtWithholdingAmount)
+        Me.LayoutPanel.Controls.Add(Me.UseLocalLayout)
         '
         '_closeButton
         '
@@ -2257,6 +2425,313 @@ Partial Class frmInvoiceDetail
         Me.FCP.Text = "FCP"
         Me.FCP.Name = "FCP"
         Me.FCP.TabIndex = 249
+        '
+        'txtCountry
+        '
+        Me.txtCountry.Name = "txtCountry"
+        Me.txtCountry.TabIndex = 250
+        '
+        'chkFullAddress
+        '
+        Me.chkFullAddress.AutoSize = True
+        Me.chkFullAddress.Text = "chkFullAddress"
+        Me.chkFullAddress.Name = "chkFullAddress"
+        Me.chkFullAddress.TabIndex = 251
+        '
+        'chkShowBuyerAndNet
+        '
+        Me.chkShowBuyerAndNet.AutoSize = True
+        Me.chkShowBuyerAndNet.Text = "chkShowBuyerAndNet"
+        Me.chkShowBuyerAndNet.Name = "chkShowBuyerAndNet"
+        Me.chkShowBuyerAndNet.TabIndex = 252
+        '
+        'chkPipeSeparator
+        '
+        Me.chkPipeSeparator.AutoSize = True
+        Me.chkPipeSeparator.Text = "chkPipeSeparator"
+        Me.chkPipeSeparator.Name = "chkPipeSeparator"
+        Me.chkPipeSeparator.TabIndex = 253
+        '
+        'txtShipVia
+        '
+        Me.txtShipVia.Name = "txtShipVia"
+        Me.txtShipVia.TabIndex = 254
+        '
+        'cboCivility
+        '
+        Me.cboCivility.Name = "cboCivility"
+        Me.cboCivility.TabIndex = 255
+        '
+        'cboCompany
+        '
+        Me.cboCompany.Name = "cboCompany"
+        Me.cboCompany.TabIndex = 256
+        '
+        'cboCopy
+        '
+        Me.cboCopy.Name = "cboCopy"
+        Me.cboCopy.TabIndex = 257
+        '
+        'chkCustomLogo
+        '
+        Me.chkCustomLogo.AutoSize = True
+        Me.chkCustomLogo.Text = "chkCustomLogo"
+        Me.chkCustomLogo.Name = "chkCustomLogo"
+        Me.chkCustomLogo.TabIndex = 258
+        '
+        'chkIsCreditNote
+        '
+        Me.chkIsCreditNote.AutoSize = True
+        Me.chkIsCreditNote.Text = "chkIsCreditNote"
+        Me.chkIsCreditNote.Name = "chkIsCreditNote"
+        Me.chkIsCreditNote.TabIndex = 259
+        '
+        'chkShowCashier
+        '
+        Me.chkShowCashier.AutoSize = True
+        Me.chkShowCashier.Text = "chkShowCashier"
+        Me.chkShowCashier.Name = "chkShowCashier"
+        Me.chkShowCashier.TabIndex = 260
+        '
+        'chkShowCustomer
+        '
+        Me.chkShowCustomer.AutoSize = True
+        Me.chkShowCustomer.Text = "chkShowCustomer"
+        Me.chkShowCustomer.Name = "chkShowCustomer"
+        Me.chkShowCustomer.TabIndex = 261
+        '
+        'chkShowDeliveryDate
+        '
+        Me.chkShowDeliveryDate.AutoSize = True
+        Me.chkShowDeliveryDate.Text = "chkShowDeliveryDate"
+        Me.chkShowDeliveryDate.Name = "chkShowDeliveryDate"
+        Me.chkShowDeliveryDate.TabIndex = 262
+        '
+        'chkShowNameCopy
+        '
+        Me.chkShowNameCopy.AutoSize = True
+        Me.chkShowNameCopy.Text = "chkShowNameCopy"
+        Me.chkShowNameCopy.Name = "chkShowNameCopy"
+        Me.chkShowNameCopy.TabIndex = 263
+        '
+        'chkShowPaymentDate
+        '
+        Me.chkShowPaymentDate.AutoSize = True
+        Me.chkShowPaymentDate.Text = "chkShowPaymentDate"
+        Me.chkShowPaymentDate.Name = "chkShowPaymentDate"
+        Me.chkShowPaymentDate.TabIndex = 264
+        '
+        'chkShowSerial
+        '
+        Me.chkShowSerial.AutoSize = True
+        Me.chkShowSerial.Text = "chkShowSerial"
+        Me.chkShowSerial.Name = "chkShowSerial"
+        Me.chkShowSerial.TabIndex = 265
+        '
+        'chkShowTaxId
+        '
+        Me.chkShowTaxId.AutoSize = True
+        Me.chkShowTaxId.Text = "chkShowTaxId"
+        Me.chkShowTaxId.Name = "chkShowTaxId"
+        Me.chkShowTaxId.TabIndex = 266
+        '
+        'chkShowTime
+        '
+        Me.chkShowTime.AutoSize = True
+        Me.chkShowTime.Text = "chkShowTime"
+        Me.chkShowTime.Name = "chkShowTime"
+        Me.chkShowTime.TabIndex = 267
+        '
+        'chkTaxReceipt
+        '
+        Me.chkTaxReceipt.AutoSize = True
+        Me.chkTaxReceipt.Text = "chkTaxReceipt"
+        Me.chkTaxReceipt.Name = "chkTaxReceipt"
+        Me.chkTaxReceipt.TabIndex = 268
+        '
+        'CurrencyDigits
+        '
+        Me.CurrencyDigits.Name = "CurrencyDigits"
+        Me.CurrencyDigits.TabIndex = 269
+        '
+        'dtpTime
+        '
+        Me.dtpTime.Name = "dtpTime"
+        Me.dtpTime.TabIndex = 270
+        '
+        'optStoredTax
+        '
+        Me.optStoredTax.AutoSize = True
+        Me.optStoredTax.Text = "optStoredTax"
+        Me.optStoredTax.Name = "optStoredTax"
+        Me.optStoredTax.TabIndex = 271
+        '
+        'txtAdditionsValue
+        '
+        Me.txtAdditionsValue.Name = "txtAdditionsValue"
+        Me.txtAdditionsValue.TabIndex = 272
+        '
+        'txtAmountInWords
+        '
+        Me.txtAmountInWords.Name = "txtAmountInWords"
+        Me.txtAmountInWords.TabIndex = 273
+        '
+        'txtAmountPaid
+        '
+        Me.txtAmountPaid.Name = "txtAmountPaid"
+        Me.txtAmountPaid.TabIndex = 274
+        '
+        'txtBranchAddress
+        '
+        Me.txtBranchAddress.Name = "txtBranchAddress"
+        Me.txtBranchAddress.TabIndex = 275
+        '
+        'txtCompanyInfo
+        '
+        Me.txtCompanyInfo.Name = "txtCompanyInfo"
+        Me.txtCompanyInfo.TabIndex = 276
+        '
+        'txtConcept
+        '
+        Me.txtConcept.Name = "txtConcept"
+        Me.txtConcept.TabIndex = 277
+        '
+        'txtConceptDetail
+        '
+        Me.txtConceptDetail.Name = "txtConceptDetail"
+        Me.txtConceptDetail.TabIndex = 278
+        '
+        'txtControlNo
+        '
+        Me.txtControlNo.Name = "txtControlNo"
+        Me.txtControlNo.TabIndex = 279
+        '
+        'txtCustomerBranch
+        '
+        Me.txtCustomerBranch.Name = "txtCustomerBranch"
+        Me.txtCustomerBranch.TabIndex = 280
+        '
+        'txtEmptyValue
+        '
+        Me.txtEmptyValue.Name = "txtEmptyValue"
+        Me.txtEmptyValue.TabIndex = 281
+        '
+        'txtLoadingPlace
+        '
+        Me.txtLoadingPlace.Name = "txtLoadingPlace"
+        Me.txtLoadingPlace.TabIndex = 282
+        '
+        'txtMainAddress
+        '
+        Me.txtMainAddress.Name = "txtMainAddress"
+        Me.txtMainAddress.TabIndex = 283
+        '
+        'txtOtherDeduction
+        '
+        Me.txtOtherDeduction.Name = "txtOtherDeduction"
+        Me.txtOtherDeduction.TabIndex = 284
+        '
+        'txtOtherTaxAmount
+        '
+        Me.txtOtherTaxAmount.Name = "txtOtherTaxAmount"
+        Me.txtOtherTaxAmount.TabIndex = 285
+        '
+        'txtPayer
+        '
+        Me.txtPayer.Name = "txtPayer"
+        Me.txtPayer.TabIndex = 286
+        '
+        'txtPayerId
+        '
+        Me.txtPayerId.Name = "txtPayerId"
+        Me.txtPayerId.TabIndex = 287
+        '
+        'txtPaymentDetails
+        '
+        Me.txtPaymentDetails.Name = "txtPaymentDetails"
+        Me.txtPaymentDetails.TabIndex = 288
+        '
+        'txtProfession
+        '
+        Me.txtProfession.Name = "txtProfession"
+        Me.txtProfession.TabIndex = 289
+        '
+        'txtPurpose
+        '
+        Me.txtPurpose.Name = "txtPurpose"
+        Me.txtPurpose.TabIndex = 290
+        '
+        'txtRectified
+        '
+        Me.txtRectified.Name = "txtRectified"
+        Me.txtRectified.TabIndex = 291
+        '
+        'txtReference2
+        '
+        Me.txtReference2.Name = "txtReference2"
+        Me.txtReference2.TabIndex = 292
+        '
+        'txtRemark2
+        '
+        Me.txtRemark2.Name = "txtRemark2"
+        Me.txtRemark2.TabIndex = 293
+        '
+        'txtSellerCode
+        '
+        Me.txtSellerCode.Name = "txtSellerCode"
+        Me.txtSellerCode.TabIndex = 294
+        '
+        'txtSeriesCode
+        '
+        Me.txtSeriesCode.Name = "txtSeriesCode"
+        Me.txtSeriesCode.TabIndex = 295
+        '
+        'txtStampDuty
+        '
+        Me.txtStampDuty.Name = "txtStampDuty"
+        Me.txtStampDuty.TabIndex = 296
+        '
+        'txtTaxOffice
+        '
+        Me.txtTaxOffice.Name = "txtTaxOffice"
+        Me.txtTaxOffice.TabIndex = 297
+        '
+        'txtTradeName
+        '
+        Me.txtTradeName.Name = "txtTradeName"
+        Me.txtTradeName.TabIndex = 298
+        '
+        'txtVatLabel
+        '
+        Me.txtVatLabel.Name = "txtVatLabel"
+        Me.txtVatLabel.TabIndex = 299
+        '
+        'txtVatLabelAlt
+        '
+        Me.txtVatLabelAlt.Name = "txtVatLabelAlt"
+        Me.txtVatLabelAlt.TabIndex = 300
+        '
+        'txtVehicle
+        '
+        Me.txtVehicle.Name = "txtVehicle"
+        Me.txtVehicle.TabIndex = 301
+        '
+        'txtWarehouseName
+        '
+        Me.txtWarehouseName.Name = "txtWarehouseName"
+        Me.txtWarehouseName.TabIndex = 302
+        '
+        'txtWithholdingAmount
+        '
+        Me.txtWithholdingAmount.Name = "txtWithholdingAmount"
+        Me.txtWithholdingAmount.TabIndex = 303
+        '
+        'UseLocalLayout
+        '
+        Me.UseLocalLayout.AutoSize = True
+        Me.UseLocalLayout.Text = "UseLocalLayout"
+        Me.UseLocalLayout.Name = "UseLocalLayout"
+        Me.UseLocalLayout.TabIndex = 304
         '
         'frmInvoiceDetail
         '
