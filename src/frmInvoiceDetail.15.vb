@@ -15,7 +15,7 @@ Partial Public Class frmInvoiceDetail
                 ApplyEnteredCode(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(_dataGridView), LineItemHolder.Invoke(e))))
             Case 10
                 ApplyItemChange(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(_dataGridView), LineItemHolder.Invoke(e))))
-                Holder43.Invoke(txtItemCode)
+                Holder043.Invoke(txtItemCode)
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(35925)
                 MeterHolder.Invoke(ReportContext.ActiveDocument.NoticeForm)
@@ -58,7 +58,7 @@ Partial Public Class frmInvoiceDetail
             RecalculateTotals()
         End If
         ' This runs whether or not the check passed.
-        Holder43.Invoke(txtItemCode)
+        Holder043.Invoke(txtItemCode)
     End Sub
 
     Private Sub UpdateSelectionState(ByVal sender As Object, ByVal e As EventArgs)
@@ -71,7 +71,7 @@ Partial Public Class frmInvoiceDetail
             SlotHolder075.Invoke(txtSelection, "")
             DepositHolder.Invoke(txtSelection, ResourceReader.ReadInt32(68832) <> 0)
         End If
-        Holder43.Invoke(txtSelection)
+        Holder043.Invoke(txtSelection)
     End Sub
 
 #Region "Options"
@@ -87,7 +87,7 @@ Partial Public Class frmInvoiceDetail
         If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(68840) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(68844) <> 0) = ResourceReader.ReadInt32(68848), 1, 0) = ResourceReader.ReadInt32(68852) Then LoadInvoiceDetail(DatabaseModule.UserName)
         ' Cleared again so later readers of the shared name do not see this selection.
         DatabaseModule.UserName = ""
-        Holder43.Invoke(_customerNameTextBox)
+        Holder043.Invoke(_customerNameTextBox)
     End Sub
 #End Region
 End Class
