@@ -52,17 +52,17 @@ Partial Public Class frmQuotationToInvoice
         LabelX1.Font = New Font(UdfSettings.strSixthFont, UdfSettings.intFifthFontSize, FontStyle.Regular, GraphicsUnit.Point, CType(UdfSettings.intFifthFontCharSet, Byte))
 
         Call setEscapeKey(Me)
-        Call windowFormLocation(btnNew, New Point(878, 5), Me.Size)
+        Call windowFormLocation(btnAddNew, New Point(878, 5), Me.Size)
 
         CheckEdit_IsSONeeded(chkAircraftOrder.Checked)
         FindQuoToInv_ResetFormControlValues(Me)
 
-        GridControl_QuotationList.Enabled = True
+        gridMaterielInfo.Enabled = True
         ConfigureQuotationGrid()
         ConfigureGridSummaries()
 
         ' Rows with any ISDEL value are hidden; only rows where it is null are listed.
-        gc_QuoToInv_Client_CodeGridView.ActiveFilterString = "isnull([ISDEL])"
+        GridView9.ActiveFilterString = "isnull([ISDEL])"
         FindClientWithCriteria(FRM_CONTROL_CLIENT_FIND_VALUE_CSD_VALUE, "")
 
         LabelX1.Text = UdfSettings.strThirdHeadLine
@@ -70,28 +70,28 @@ Partial Public Class frmQuotationToInvoice
     End Sub
 
     Private Sub ConfigureGridSummaries()
-        GridView_QuotationList.RefreshData()
+        GridView9.RefreshData()
         ' Clearing first keeps a repeat call from stacking a second set of group sums on the view.
-        GridView_QuotationList.GroupSummary.Clear()
-        GridView_QuotationList.OptionsView.ShowFooter = True
+        GridView9.GroupSummary.Clear()
+        GridView9.OptionsView.ShowFooter = True
         ' Column totals only appear with the footer on; group footers are always shown so each
         ' group's sums stay visible.
-        GridView_QuotationList.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
+        GridView9.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
 
         Dim firstColumn As GridColumn = New GridColumn()
         ' The column must exist under this name before this runs, or the lookup gives Nothing and
         ' the next line fails.
-        firstColumn = GridView_QuotationList.Columns(StringTable2.GetString(27584))
+        firstColumn = GridView9.Columns(StringTable2.GetString(27584))
         firstColumn.SummaryItem.SummaryType = SummaryItemType.Sum
         firstColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
         ' Sums the same field per group, alongside the grand total in the footer.
-        Dim firstGroupItem As GridGroupSummaryItem = GridView_QuotationList.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(27584))
+        Dim firstGroupItem As GridGroupSummaryItem = GridView9.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(27584))
 
         Dim secondColumn As GridColumn = New GridColumn()
-        secondColumn = GridView_QuotationList.Columns(StringTable2.GetString(183666))
+        secondColumn = GridView9.Columns(StringTable2.GetString(183666))
         secondColumn.SummaryItem.SummaryType = SummaryItemType.Sum
         secondColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        Dim secondGroupItem As GridGroupSummaryItem = GridView_QuotationList.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(183666))
+        Dim secondGroupItem As GridGroupSummaryItem = GridView9.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(183666))
     End Sub
 
 End Class

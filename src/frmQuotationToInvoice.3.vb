@@ -24,9 +24,9 @@ Partial Public Class frmQuotationToInvoice
         Dim col As GridColumn = New GridColumn()
         ' Clearing first means calling this again replaces the columns instead of adding a second
         ' set.
-        gv_QuotationToInvoice.Columns.Clear()
+        GridView9.Columns.Clear()
 
-        col = gv_QuotationToInvoice.Columns.AddField(StringTable2.GetString(205762))
+        col = GridView9.Columns.AddField(StringTable2.GetString(205762))
         col.Caption = StringTable2.GetString(205762)
         ' Any unbound type other than Bound makes the grid request this column's values instead of
         ' reading them from the data source field.
@@ -35,39 +35,39 @@ Partial Public Class frmQuotationToInvoice
         ' it.
         col.Visible = ResourceReader.ReadInt32(108656) <> 0
 
-        col = gv_QuotationToInvoice.Columns.AddField(StringTable2.GetString(27341))
+        col = GridView9.Columns.AddField(StringTable2.GetString(27341))
         col.Caption = StringTable2.GetString(27360)
         col.UnboundType = CType(ResourceReader.ReadInt32(108660), UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(108664) <> 0
 
-        col = gv_QuotationToInvoice.Columns.AddField(StringTable2.GetString(121696))
+        col = GridView9.Columns.AddField(StringTable2.GetString(121696))
         ' Only some columns get a Name, so looking a column up by name works only for those.
         col.Name = StringTable2.GetString(121696)
         col.Caption = StringTable2.GetString(222897)
         col.UnboundType = CType(ResourceReader.ReadInt32(108668), UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(108672) <> 0
 
-        col = gv_QuotationToInvoice.Columns.AddField(StringTable2.GetString(27406))
+        col = GridView9.Columns.AddField(StringTable2.GetString(27406))
         col.Name = StringTable2.GetString(27406)
         col.Caption = StringTable2.GetString(27431)
         col.UnboundType = CType(ResourceReader.ReadInt32(108676), UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(108680) <> 0
 
-        col = gv_QuotationToInvoice.Columns.AddField(StringTable2.GetString(121719))
+        col = GridView9.Columns.AddField(StringTable2.GetString(121719))
         col.Caption = StringTable2.GetString(12823)
         col.UnboundType = CType(ResourceReader.ReadInt32(108684), UnboundColumnType)
         col.AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(108688), HorzAlignment)
         col.AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(108692), HorzAlignment)
         col.Visible = ResourceReader.ReadInt32(108696) <> 0
 
-        col = gv_QuotationToInvoice.Columns.AddField(StringTable2.GetString(27452))
+        col = GridView9.Columns.AddField(StringTable2.GetString(27452))
         col.Caption = StringTable2.GetString(27467)
         col.UnboundType = CType(ResourceReader.ReadInt32(108700), UnboundColumnType)
         col.AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(108704), HorzAlignment)
         col.AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(108708), HorzAlignment)
         col.Visible = ResourceReader.ReadInt32(108712) <> 0
 
-        col = gv_QuotationToInvoice.Columns.AddField(StringTable2.GetString(183666))
+        col = GridView9.Columns.AddField(StringTable2.GetString(183666))
         col.Name = StringTable2.GetString(183666)
         col.Caption = StringTable2.GetString(183689)
         col.UnboundType = CType(ResourceReader.ReadInt32(108716), UnboundColumnType)
@@ -75,7 +75,7 @@ Partial Public Class frmQuotationToInvoice
         col.AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(108724), HorzAlignment)
         col.Visible = ResourceReader.ReadInt32(108728) <> 0
 
-        col = gv_QuotationToInvoice.Columns.AddField(StringTable2.GetString(27584))
+        col = GridView9.Columns.AddField(StringTable2.GetString(27584))
         Dim view As GridView
         With col
             .Caption = StringTable2.GetString(13209)
@@ -90,7 +90,7 @@ Partial Public Class frmQuotationToInvoice
         End With
 
         ' DirectCast throws if the main view is not a GridView.
-        view = DirectCast(grd_QuotationToInvoice.MainView, GridView)
+        view = DirectCast(gridMaterielInfo.MainView, GridView)
         ' DefaultFont is shared, so it applies to every DevExpress appearance that has no font of
         ' its own, not just to this grid.
         AppearanceObject.DefaultFont = New Font(StringTable2.GetString(538), ResourceReader.ReadSingle(108752))
@@ -102,7 +102,7 @@ Partial Public Class frmQuotationToInvoice
             .OptionsFind.AlwaysVisible = ResourceReader.ReadInt32(108768) <> 0
         End With
 
-        With gv_QuotationToInvoice
+        With GridView9
             .RowHeight = ResourceReader.ReadInt32(108772)
             .ColumnPanelRowHeight = ResourceReader.ReadInt32(108776)
             ' The style is a flags value, so one stored integer can combine bold, italic and the

@@ -13,18 +13,18 @@ Partial Public Class frmQuotationToInvoice
         If bolOnRowClick = True Then
             If lngSelectedQuotationId = ResourceReader.ReadInt32(108848) Then
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(224304) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(28728) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(28785) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(28848) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37719) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37770) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37819) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37880) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37933) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37988) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(222541) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(28968) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(29031) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28728) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28785) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28848) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37719) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37770) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37819) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37880) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37933) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37988) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(222541) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28968) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(29031) &
                     RecordStore.Product.CompanyId & StringTable2.GetString(229899)
             Else
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(229986) & lngSelectedQuotationId &
@@ -66,9 +66,9 @@ Partial Public Class frmQuotationToInvoice
 
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
-        txtSearchBy.Text = ""
-        txtSearchBy.Focus()
-        lblTotalRecords.Text = StringTable2.GetString(29531) & lngRow & StringTable2.GetString(29550)
+        txtSearch.Text = ""
+        txtSearch.Focus()
+        lblRecordCount.Text = StringTable2.GetString(29531) & lngRow & StringTable2.GetString(29550)
 
         Return _dataTable
     End Function

@@ -10,17 +10,17 @@ Partial Public Class frmQuotationToInvoice
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub ConvertQuotationToInvoice2(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If TryCast(GrdDetail.MainView, GridView).RowCount = 0 Then Exit Sub
-        _invoiceTotal = CLng(GrdDetailView.GetRowCellValue(GrdDetailView.GetSelectedRows()(0), StringTable2.GetString(205762)))
+        If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then Exit Sub
+        _invoiceTotal = CLng(GridView9.GetRowCellValue(GridView9.GetSelectedRows()(0), StringTable2.GetString(205762)))
         ' Only a positive total goes on to the prompt. A zero or negative total exits silently.
         If IsNothing(_invoiceTotal) Or (_invoiceTotal > 0) = False Then Exit Sub
-        Dim sInvoiceNo As String = CStr(GrdDetailView.GetRowCellValue(GrdDetailView.GetSelectedRows()(0), StringTable2.GetString(121696)))
+        Dim sInvoiceNo As String = CStr(GridView9.GetRowCellValue(GridView9.GetSelectedRows()(0), StringTable2.GetString(121696)))
         ' The No button is the default, so pressing Enter at this prompt declines the conversion.
         ' vbYes and DialogResult.Yes share the value 6, so the Byte comparison still matches.
         Dim _Response As Byte = MessageBox.Show(StringTable2.GetString(230037) & sInvoiceNo & StringTable2.GetString(38592), StringTable2.GetString(38629), MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If _Response = vbYes Then
             ' The grid is checked again after the modal prompt, before any flags change.
-            If TryCast(GrdDetail.MainView, GridView).RowCount = 0 Then Exit Sub
+            If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then Exit Sub
             ' These flags are reset before the detail form is opened, so it never sees the
             ' previous state.
             DatabaseModule.IsDataLoaded = False
@@ -53,13 +53,13 @@ Partial Public Class frmQuotationToInvoice
     End Sub
 
     Private Sub SaveQuotationClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GrdDetail.DataSource = BuildInvoiceTable(False, 0)
+        gridMaterielInfo.DataSource = BuildInvoiceTable(False, 0)
         ConfigureQuotationGrid()
         ConfigureGridSummaries()
     End Sub
 
     Private Sub ConvertButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If TryCast(GrdDetail.MainView, GridView).RowCount = 0 Then Exit Sub
+        If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then Exit Sub
         ConvertQuotationToInvoice2(sender, e)
     End Sub
 
@@ -72,7 +72,7 @@ Partial Public Class frmQuotationToInvoice
             txtQuantity.EditValue = Replace(CStr(txtQuantity.EditValue), StringTable2.GetString(232), "")
             txtQuantity.EditValue = Replace(CStr(txtQuantity.EditValue), StringTable2.GetString(10647), "")
             txtQuantity.EditValue = Replace(CStr(txtQuantity.EditValue), StringTable2.GetString(10650), "")
-            GrdDetail.DataSource = BuildInvoiceTable(False, 0)
+            gridMaterielInfo.DataSource = BuildInvoiceTable(False, 0)
             ConfigureQuotationGrid()
             ConfigureGridSummaries()
         End If
@@ -86,38 +86,38 @@ Partial Public Class frmQuotationToInvoice
     End Sub
 
     Private Sub OnItemSelectedPopulate(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GrdDetailView.RowCount = 0 Then Exit Sub
-        GrdDetailView.PopulateColumns()
-        GrdDetailView.GroupSummary.Clear()
+        If GridView9.RowCount = 0 Then Exit Sub
+        GridView9.PopulateColumns()
+        GridView9.GroupSummary.Clear()
         btnConvert.Enabled = True
         btnSave.Enabled = True
         ' This column is only hidden here. ConfigureGroupSummaries also groups by it.
-        GrdDetailView.Columns(StringTable2.GetString(121719)).Visible = False
+        GridView9.Columns(StringTable2.GetString(121719)).Visible = False
     End Sub
 
     Private Sub ConfigureGroupSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GrdDetailView.RowCount = 0 Then Exit Sub
-        GrdDetailView.PopulateColumns()
-        GrdDetailView.GroupSummary.Clear()
+        If GridView9.RowCount = 0 Then Exit Sub
+        GridView9.PopulateColumns()
+        GridView9.GroupSummary.Clear()
         btnConvert.Enabled = True
         btnSave.Enabled = True
         ' The grid is grouped first and the column hidden afterwards, and the rows stay grouped.
-        GrdDetailView.Columns(StringTable2.GetString(121719)).GroupIndex = 0
-        GrdDetailView.Columns(StringTable2.GetString(121719)).Visible = False
+        GridView9.Columns(StringTable2.GetString(121719)).GroupIndex = 0
+        GridView9.Columns(StringTable2.GetString(121719)).Visible = False
         ' Group footers always show, so the per-group sums stay visible.
-        GrdDetailView.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
+        GridView9.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
 
         Dim countItem As New GridGroupSummaryItem()
         countItem.FieldName = StringTable2.GetString(121719)
         countItem.SummaryType = SummaryItemType.Count
-        GrdDetailView.GroupSummary.Add(countItem)
+        GridView9.GroupSummary.Add(countItem)
 
         Dim sumItem As New GridGroupSummaryItem()
         sumItem.FieldName = StringTable2.GetString(27584)
         sumItem.SummaryType = SummaryItemType.Sum
         sumItem.DisplayFormat = StringTable2.GetString(31930)
         ' The sum appears under its own column in each group footer.
-        sumItem.ShowInGroupColumnFooter = GrdDetailView.Columns(StringTable2.GetString(27584))
-        GrdDetailView.GroupSummary.Add(sumItem)
+        sumItem.ShowInGroupColumnFooter = GridView9.Columns(StringTable2.GetString(27584))
+        GridView9.GroupSummary.Add(sumItem)
     End Sub
 End Class

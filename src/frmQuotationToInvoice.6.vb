@@ -6,13 +6,13 @@ Partial Public Class frmQuotationToInvoice
 
     Private Sub ExportInvoiceFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim objdlgsave As SaveFileDialog
-        If grdBillItem.RowCount = 0 Then
+        If GridView9.RowCount = 0 Then
         Else
             objdlgsave = New SaveFileDialog()
             With objdlgsave
                 ' The .xls format holds at most 65,536 rows per sheet, so longer lists are offered
                 ' only .xlsx.
-                If grdBillItem.RowCount < 65536 Then
+                If GridView9.RowCount < 65536 Then
                     .Filter = "Excel 97-2003 Workbook (*.xls)|*.xls"
                 Else
                     .Filter = "Excel Workbook (*.xlsx)|*.xlsx"
@@ -26,9 +26,9 @@ Partial Public Class frmQuotationToInvoice
                 ' Compares the last four characters without regard to case: "List.XLS" gives
                 ' ".XLS" and exports as .xls, while "List.xlsx" gives "xlsx" and exports as .xlsx.
                 If String.Compare(Strings.Right(objdlgsave.FileName, 4), ".xls", True) = 0 Then
-                    Call DgrQuotation.ExportToXls(objdlgsave.FileName)
+                    Call gridMaterielInfo.ExportToXls(objdlgsave.FileName)
                 Else
-                    Call DgrQuotation.ExportToXlsx(objdlgsave.FileName)
+                    Call gridMaterielInfo.ExportToXlsx(objdlgsave.FileName)
                 End If
                 ' Opens the saved file in the program Windows associates with its extension.
                 System.Diagnostics.Process.Start(objdlgsave.FileName)
@@ -39,20 +39,20 @@ Partial Public Class frmQuotationToInvoice
     Private Sub ConvertQuotationToInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim strQuotationNo As String
         Dim yes As Byte
-        If TryCast(DgrQuotation.MainView, GridView).RowCount = 0 Then
+        If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then
         Else
             ' Only the first selected row's total is read; a zero or negative total ends here with
             ' no prompt.
-            _invoiceTotal = CLng(grdBillItem.GetRowCellValue(grdBillItem.GetSelectedRows()(0), "TotalValue"))
+            _invoiceTotal = CLng(GridView9.GetRowCellValue(GridView9.GetSelectedRows()(0), "TotalValue"))
             If IsDBNull(_invoiceTotal) Or (_invoiceTotal > 0) = False Then
                 Exit Sub
             End If
-            strQuotationNo = CStr(grdBillItem.GetRowCellValue(grdBillItem.GetSelectedRows()(0), "InvoiceNo"))
+            strQuotationNo = CStr(GridView9.GetRowCellValue(GridView9.GetSelectedRows()(0), "InvoiceNo"))
             ' No is the default button, so pressing Enter on the prompt does not convert.
             yes = MessageBox.Show("Do You Want To Convert " & strQuotationNo & " Into Invoice", ConMessageCaption, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             ' 6 is DialogResult.Yes.
             If yes = 6 Then
-                If TryCast(DgrQuotation.MainView, GridView).RowCount = 0 Then
+                If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then
                     Exit Sub
                 End If
                 DatabaseModule.IsDataLoaded = True
@@ -65,7 +65,7 @@ Partial Public Class frmQuotationToInvoice
     End Sub
 
     Private Sub CheckQuotationStatus(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If TryCast(DgrQuotation.MainView, GridView).RowCount = 0 Then
+        If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then
         End If
     End Sub
 

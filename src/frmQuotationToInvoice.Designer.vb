@@ -1,12 +1,45 @@
 Partial Class frmQuotationToInvoice
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Friend WithEvents radialMenu As DevComponents.DotNetBar.Metro.MetroToolbar
+    Friend WithEvents lblPrdtType As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnSave As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDelete As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAddNew As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnClose As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNext As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrevious As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnLast As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnFirst As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnEmail As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnView As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDuplicate As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnApply As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnUpdate As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAdd As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents groupMaterielInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents grpOrderInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents btnFilePath As System.Windows.Forms.Button
+    Friend WithEvents dtpOrderDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblOrderDate As System.Windows.Forms.Label
+    Friend WithEvents dtpDueDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblDueDate As System.Windows.Forms.Label
+    Friend WithEvents gridMaterielInfo As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView9 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnBrowse As System.Windows.Forms.Button
+    Friend WithEvents lblFileList As System.Windows.Forms.Label
+    Friend WithEvents lblFilePath As System.Windows.Forms.Label
+    Friend WithEvents txtFilePath As System.Windows.Forms.TextBox
+    Friend WithEvents txtQuantity As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnConvert As System.Windows.Forms.Button
+    Friend WithEvents chkAircraftOrder As System.Windows.Forms.CheckBox
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmQuotationToInvoice))
         Dim GridLevelNode1 As DevExpress.XtraGrid.GridLevelNode = New DevExpress.XtraGrid.GridLevelNode()
         Me.radialMenu = New DevComponents.DotNetBar.Metro.MetroToolbar()
         Me.lblPrdtType = New DevComponents.DotNetBar.LabelX()
@@ -38,6 +71,12 @@ Partial Class frmQuotationToInvoice
         Me.lblFileList = New System.Windows.Forms.Label()
         Me.lblFilePath = New System.Windows.Forms.Label()
         Me.txtFilePath = New System.Windows.Forms.TextBox()
+        Me.txtSearch = New System.Windows.Forms.TextBox()
+        Me.txtQuantity = New DevExpress.XtraEditors.TextEdit()
+        Me.btnConvert = New System.Windows.Forms.Button()
+        Me.chkAircraftOrder = New System.Windows.Forms.CheckBox()
+        Me.lblRecordCount = New System.Windows.Forms.Label()
+        Me.LabelX1 = New DevComponents.DotNetBar.LabelX()
         Me.radialMenu.SuspendLayout()
         Me.groupMaterielInfo.SuspendLayout()
         Me.grpOrderInfo.SuspendLayout()
@@ -81,7 +120,6 @@ Partial Class frmQuotationToInvoice
         'btnSave
         '
         Me.btnSave.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
         Me.btnSave.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Text = "Save"
@@ -90,7 +128,6 @@ Partial Class frmQuotationToInvoice
         'btnDelete
         '
         Me.btnDelete.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDelete.Image = CType(resources.GetObject("btnDelete.Image"), System.Drawing.Image)
         Me.btnDelete.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.Text = "Delete"
@@ -100,7 +137,6 @@ Partial Class frmQuotationToInvoice
         '
         Me.btnAddNew.BeginGroup = True
         Me.btnAddNew.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAddNew.Image = CType(resources.GetObject("btnAddNew.Image"), System.Drawing.Image)
         Me.btnAddNew.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAddNew.Name = "btnAddNew"
         Me.btnAddNew.Text = "Add New"
@@ -109,7 +145,6 @@ Partial Class frmQuotationToInvoice
         'btnClose
         '
         Me.btnClose.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.btnClose.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Text = "Close"
@@ -118,7 +153,6 @@ Partial Class frmQuotationToInvoice
         'btnNext
         '
         Me.btnNext.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnNext.Image = CType(resources.GetObject("btnNext.Image"), System.Drawing.Image)
         Me.btnNext.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNext.Name = "btnNext"
         Me.btnNext.Text = "Next"
@@ -128,7 +162,6 @@ Partial Class frmQuotationToInvoice
         '
         Me.btnPrevious.BeginGroup = True
         Me.btnPrevious.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrevious.Image = CType(resources.GetObject("btnPrevious.Image"), System.Drawing.Image)
         Me.btnPrevious.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrevious.Name = "btnPrevious"
         Me.btnPrevious.Text = "Previous"
@@ -137,7 +170,6 @@ Partial Class frmQuotationToInvoice
         'btnLast
         '
         Me.btnLast.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnLast.Image = CType(resources.GetObject("btnLast.Image"), System.Drawing.Image)
         Me.btnLast.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnLast.Name = "btnLast"
         Me.btnLast.Text = "Last"
@@ -147,7 +179,6 @@ Partial Class frmQuotationToInvoice
         Me.btnFirst.BeginGroup = True
         Me.btnFirst.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnFirst.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnFirst.Image = CType(resources.GetObject("btnFirst.Image"), System.Drawing.Image)
         Me.btnFirst.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFirst.Name = "btnFirst"
         Me.btnFirst.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnPrint, Me.BtnEmail})
@@ -156,13 +187,11 @@ Partial Class frmQuotationToInvoice
         '
         'btnPrint
         '
-        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.Text = "Print"
         '
         'BtnEmail
         '
-        Me.BtnEmail.Image = CType(resources.GetObject("BtnEmail.Image"), System.Drawing.Image)
         Me.BtnEmail.Name = "BtnEmail"
         Me.BtnEmail.Text = "Email"
         '
@@ -170,7 +199,6 @@ Partial Class frmQuotationToInvoice
         '
         Me.btnView.BeginGroup = True
         Me.btnView.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnView.Image = CType(resources.GetObject("btnView.Image"), System.Drawing.Image)
         Me.btnView.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnView.Name = "btnView"
         Me.btnView.SubItemsExpandWidth = 14
@@ -181,7 +209,6 @@ Partial Class frmQuotationToInvoice
         '
         Me.btnDuplicate.BeginGroup = True
         Me.btnDuplicate.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDuplicate.Image = CType(resources.GetObject("btnDuplicate.Image"), System.Drawing.Image)
         Me.btnDuplicate.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDuplicate.Name = "btnDuplicate"
         Me.btnDuplicate.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnApply, Me.btnUpdate})
@@ -192,14 +219,12 @@ Partial Class frmQuotationToInvoice
         'btnApply
         '
         Me.btnApply.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnApply.Image = CType(resources.GetObject("btnApply.Image"), System.Drawing.Image)
         Me.btnApply.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnApply.Name = "btnApply"
         Me.btnApply.Text = "Apply"
         '
         'btnUpdate
         '
-        Me.btnUpdate.Image = CType(resources.GetObject("btnUpdate.Image"), System.Drawing.Image)
         Me.btnUpdate.Name = "btnUpdate"
         Me.btnUpdate.Text = "Update"
         '
@@ -207,7 +232,6 @@ Partial Class frmQuotationToInvoice
         '
         Me.btnAdd.BeginGroup = True
         Me.btnAdd.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAdd.Image = CType(resources.GetObject("btnAdd.Image"), System.Drawing.Image)
         Me.btnAdd.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.Text = "Add"
@@ -223,6 +247,12 @@ Partial Class frmQuotationToInvoice
         Me.groupMaterielInfo.Controls.Add(Me.lblFileList)
         Me.groupMaterielInfo.Controls.Add(Me.lblFilePath)
         Me.groupMaterielInfo.Controls.Add(Me.txtFilePath)
+        Me.groupMaterielInfo.Controls.Add(Me.txtSearch)
+        Me.groupMaterielInfo.Controls.Add(Me.txtQuantity)
+        Me.groupMaterielInfo.Controls.Add(Me.btnConvert)
+        Me.groupMaterielInfo.Controls.Add(Me.chkAircraftOrder)
+        Me.groupMaterielInfo.Controls.Add(Me.lblRecordCount)
+        Me.groupMaterielInfo.Controls.Add(Me.LabelX1)
         Me.groupMaterielInfo.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.groupMaterielInfo.ForeColor = System.Drawing.Color.Black
         Me.groupMaterielInfo.Location = New System.Drawing.Point(2, 246)
@@ -256,7 +286,6 @@ Partial Class frmQuotationToInvoice
         Me.btnFilePath.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.btnFilePath.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnFilePath.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnFilePath.Image = CType(resources.GetObject("btnFilePath.Image"), System.Drawing.Image)
         Me.btnFilePath.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnFilePath.Location = New System.Drawing.Point(700, 25)
         Me.btnFilePath.Name = "btnFilePath"
@@ -355,7 +384,6 @@ Partial Class frmQuotationToInvoice
         Me.btnBrowse.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(183, Byte), Integer))
         Me.btnBrowse.Cursor = System.Windows.Forms.Cursors.Hand
         Me.btnBrowse.ForeColor = System.Drawing.Color.Black
-        Me.btnBrowse.Image = CType(resources.GetObject("btnBrowse.Image"), System.Drawing.Image)
         Me.btnBrowse.Location = New System.Drawing.Point(820, 28)
         Me.btnBrowse.Name = "btnBrowse"
         Me.btnBrowse.Size = New System.Drawing.Size(68, 28)
@@ -396,6 +424,50 @@ Partial Class frmQuotationToInvoice
         Me.txtFilePath.Size = New System.Drawing.Size(357, 27)
         Me.txtFilePath.TabIndex = 4
         '
+        'txtSearch
+        '
+        Me.txtSearch.Location = New System.Drawing.Point(457, 60)
+        Me.txtSearch.Name = "txtSearch"
+        Me.txtSearch.Size = New System.Drawing.Size(200, 27)
+        Me.txtSearch.TabIndex = 5
+        '
+        'txtQuantity
+        '
+        Me.txtQuantity.Location = New System.Drawing.Point(663, 60)
+        Me.txtQuantity.Name = "txtQuantity"
+        Me.txtQuantity.Size = New System.Drawing.Size(151, 27)
+        Me.txtQuantity.TabIndex = 6
+        '
+        'btnConvert
+        '
+        Me.btnConvert.Location = New System.Drawing.Point(457, 93)
+        Me.btnConvert.Name = "btnConvert"
+        Me.btnConvert.Size = New System.Drawing.Size(110, 30)
+        Me.btnConvert.TabIndex = 7
+        Me.btnConvert.Text = "btnConvert"
+        '
+        'chkAircraftOrder
+        '
+        Me.chkAircraftOrder.AutoSize = True
+        Me.chkAircraftOrder.Location = New System.Drawing.Point(573, 97)
+        Me.chkAircraftOrder.Name = "chkAircraftOrder"
+        Me.chkAircraftOrder.TabIndex = 8
+        Me.chkAircraftOrder.Text = "chkAircraftOrder"
+        '
+        'lblRecordCount
+        '
+        Me.lblRecordCount.AutoSize = True
+        Me.lblRecordCount.Location = New System.Drawing.Point(457, 129)
+        Me.lblRecordCount.Name = "lblRecordCount"
+        Me.lblRecordCount.TabIndex = 9
+        '
+        'LabelX1
+        '
+        Me.LabelX1.Location = New System.Drawing.Point(457, 150)
+        Me.LabelX1.Name = "LabelX1"
+        Me.LabelX1.Size = New System.Drawing.Size(357, 25)
+        Me.LabelX1.TabIndex = 10
+        '
         'frmQuotationToInvoice
         '
         Me.Appearance.ForeColor = System.Drawing.Color.Black
@@ -408,7 +480,6 @@ Partial Class frmQuotationToInvoice
         Me.Controls.Add(Me.radialMenu)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MinimumSize = New System.Drawing.Size(800, 511)
         Me.Name = "frmQuotationToInvoice"
