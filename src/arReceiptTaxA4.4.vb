@@ -18,7 +18,7 @@ Partial Public Class arReceiptTaxA4
         ' The client, cheque and type labels keep what they had, and the logo, header, footer,
         ' date and layout steps below still run.
         If SlotHolder106.Evaluate(TextConverter.Invoke(Me.txtReceiptNumber), "", ResourceReader.ReadInt32(241124) <> 0) = ResourceReader.ReadInt32(241128) Then
-            With ReportContext.ActiveDocument.InvoiceForm
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ProtectedSelfHolder040.Invoke(Me.txtTotal, "")
                 ProtectedSelfHolder040.Invoke(Me.txtAdvance, "")
                 ProtectedSelfHolder040.Invoke(Me.txtBalance, "")
@@ -33,37 +33,37 @@ Partial Public Class arReceiptTaxA4
                 ProtectedSelfHolder040.Invoke(Me.txtNote, "")
             End With
         Else
-            With ReportContext.ActiveDocument.InvoiceForm
-                If BoolConverter.Invoke(.chkDetailed) Then
-                    ProtectedSelfHolder040.Invoke(Me.txtTotal, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtTotal)), StringTable2.GetString(9062)))
+            With ReportContext.ActiveDocument.InvoiceDetail
+                If BoolConverter.Invoke(._chkShowDetail) Then
+                    ProtectedSelfHolder040.Invoke(Me.txtTotal, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(._grandTotalTextBox)), StringTable2.GetString(9062)))
                     ProtectedSelfHolder040.Invoke(Me.txtAdvance, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtAdvancePaid)), StringTable2.GetString(9062)))
-                    TextSetter.Invoke(Me.lblClientName, InstanceHolder095.Evaluate(StringTable2.GetString(295484), Holder045.Invoke(.txtClientName), StringTable2.GetString(10647)))
-                    ProtectedSelfHolder040.Invoke(Me.txtWithholding, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtWithholding)), StringTable2.GetString(9062)))
+                    TextSetter.Invoke(Me.lblClientName, InstanceHolder095.Evaluate(StringTable2.GetString(295484), Holder045.Invoke(._customerNameTextBox), StringTable2.GetString(10647)))
+                    ProtectedSelfHolder040.Invoke(Me.txtWithholding, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtWithholdingAmount)), StringTable2.GetString(9062)))
                     ProtectedSelfHolder040.Invoke(Me.txtStamp, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtStampDuty)), StringTable2.GetString(9062)))
-                    If ReceiptHolder.Invoke(.cbPaymentMode) = ResourceReader.ReadInt32(241132) Then
+                    If ReceiptHolder.Invoke(._payMethodComboBox) = ResourceReader.ReadInt32(241132) Then
                         ' The balance parses back the text already written to txtAdvance,
                         ' txtWithholding and txtStamp, so those three assignments must stay above
                         ' this one. For example, total 1000, advance 200, withholding 50 and stamp
                         ' 10 give 1000 - 200 - 50 - 10 = 740 here.
-                        ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtTotal)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtWithholding)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtStamp)), StringTable2.GetString(9062)))
+                        ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(._grandTotalTextBox)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtWithholding)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtStamp)), StringTable2.GetString(9062)))
                     Else
                         ' In any other payment mode the stamp is not deducted. The same figures
                         ' give 1000 - 200 - 50 = 750, though txtStamp still shows 10.
-                        ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtTotal)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtWithholding)), StringTable2.GetString(9062)))
+                        ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(._grandTotalTextBox)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtWithholding)), StringTable2.GetString(9062)))
                     End If
                     ProtectedSelfHolder040.Invoke(Me.txtAmount, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtAmount)), StringTable2.GetString(9062)))
                     ' The words are built from the formatted txtAmount text, not from the form
                     ' field, so this line must follow the one that fills txtAmount.
                     ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Evaluate(DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtAmount)))))
-                    If BoolConverter.Invoke(.chkShowNote) Then
-                        ProtectedSelfHolder040.Invoke(Me.txtNote, DayHolder.Evaluate("", PolicyHolder.Invoke(SelfHolder042.Evaluate(Holder045.Invoke(.txtNote), StringTable2.GetString(232), ""))))
+                    If BoolConverter.Invoke(._printRemarkCheckBox) Then
+                        ProtectedSelfHolder040.Invoke(Me.txtNote, DayHolder.Evaluate("", PolicyHolder.Invoke(SelfHolder042.Evaluate(Holder045.Invoke(._remarkTextBox)), StringTable2.GetString(232), "")))
                     Else
                         ProtectedSelfHolder040.Invoke(Me.txtNote, "")
                     End If
                     ' Only types 2 to 4 fill the cheque date and number and set the cheque labels.
                     ' Types 0 and 1, and any value outside 0 to 4, leave those controls as the
                     ' layout has them.
-                    Select Case ReceiptHolder.Invoke(.cbReceiptType)
+                    Select Case ReceiptHolder.Invoke(.cmbInvoiceType)
                         Case 0
                             SlotHolder053.Invoke(Me.lblType1, ResourceReader.ReadInt32(241136) <> 0)
                             SlotHolder053.Invoke(Me.lblType2, ResourceReader.ReadInt32(241140) <> 0)
@@ -102,13 +102,13 @@ Partial Public Class arReceiptTaxA4
                             Holder009.Invoke(Me.lblChequeDate, ResourceReader.ReadInt32(241232) <> 0)
                             Holder009.Invoke(Me.lblChequeNumber, ResourceReader.ReadInt32(241236) <> 0)
                     End Select
-                    ProtectedSelfHolder040.Invoke(Me.txtReference, Holder045.Invoke(.txtReference))
+                    ProtectedSelfHolder040.Invoke(Me.txtReference, Holder045.Invoke(._referenceDocTextBox))
                 Else
                     ' Without the detailed option, every amount box shows the same unformatted
                     ' paid amount and no amount in words is printed.
                     ProtectedSelfHolder040.Invoke(Me.txtTotal, Holder045.Invoke(.txtAmountPaid))
                     ProtectedSelfHolder040.Invoke(Me.txtAdvance, Holder045.Invoke(.txtAmountPaid))
-                    TextSetter.Invoke(Me.lblClientName, InstanceHolder095.Evaluate(StringTable2.GetString(295484), Holder045.Invoke(.txtClientName), StringTable2.GetString(10647)))
+                    TextSetter.Invoke(Me.lblClientName, InstanceHolder095.Evaluate(StringTable2.GetString(295484), Holder045.Invoke(._customerNameTextBox), StringTable2.GetString(10647)))
                     ProtectedSelfHolder040.Invoke(Me.txtWithholding, Holder045.Invoke(.txtAmountPaid))
                     ProtectedSelfHolder040.Invoke(Me.txtStamp, Holder045.Invoke(.txtAmountPaid))
                     ProtectedSelfHolder040.Invoke(Me.txtBalance, Holder045.Invoke(.txtAmountPaid))
@@ -118,8 +118,8 @@ Partial Public Class arReceiptTaxA4
             End With
         End If
 
-        With ReportContext.ActiveDocument.InvoiceForm
-            If RecordStore.Defaults.ShowLogo Then
+        With ReportContext.ActiveDocument.InvoiceDetail
+            If RecordStore.Product.ShowLogo Then
                 ' The check and the load build the path from the same two parts. When the check
                 ' fails, the picture is not loaded and only its visibility is set.
                 If SlotHolder115.Evaluate(DayHolder.Evaluate(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)) Then
@@ -131,11 +131,11 @@ Partial Public Class arReceiptTaxA4
             Else
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(241248) <> 0)
             End If
-            If RecordStore.Defaults.ShowStamp Then
+            If RecordStore.Product.ShowStamp Then
                 ' Same rule as the logo: the stamp image is loaded only when the check on its path
                 ' passes.
-                If SlotHolder115.Evaluate(DayHolder.Evaluate(DatabaseModule.MessageText, RecordStore.Defaults.StampFile)) Then
-                    InstanceHolder113.Invoke(Me.picStamp, SelfHolder013.Evaluate(DayHolder.Evaluate(DatabaseModule.MessageText, RecordStore.Defaults.StampFile)))
+                If SlotHolder115.Evaluate(DayHolder.Evaluate(DatabaseModule.MessageText, RecordStore.Product.StampFile)) Then
+                    InstanceHolder113.Invoke(Me.picStamp, SelfHolder013.Evaluate(DayHolder.Evaluate(DatabaseModule.MessageText, RecordStore.Product.StampFile)))
                     Holder009.Invoke(Me.picStamp, ResourceReader.ReadInt32(241252) <> 0)
                 Else
                     Holder009.Invoke(Me.picStamp, ResourceReader.ReadInt32(241256) <> 0)
@@ -143,49 +143,49 @@ Partial Public Class arReceiptTaxA4
             Else
                 Holder009.Invoke(Me.picStamp, ResourceReader.ReadInt32(241260) <> 0)
             End If
-            If RecordStore.Defaults.ShowHeader Then
+            If RecordStore.Product.ShowHeader Then
                 ' Header text and font are set only when this check holds. Otherwise lblHeader
                 ' keeps whatever text it already has.
-                If If(SlotHolder106.Evaluate(SelfHolder042.Evaluate(RecordStore.Defaults.HeaderText), "", ResourceReader.ReadInt32(241264) <> 0) = ResourceReader.ReadInt32(241268), 1, 0) = ResourceReader.ReadInt32(241272) Then
-                    TextSetter.Invoke(Me.lblHeader, InstanceHolder095.Evaluate(StringTable2.GetString(303845), RecordStore.Defaults.HeaderText, StringTable2.GetString(24774)))
+                If If(SlotHolder106.Evaluate(SelfHolder042.Evaluate(RecordStore.Product.HeaderText1), "", ResourceReader.ReadInt32(241264) <> 0) = ResourceReader.ReadInt32(241268), 1, 0) = ResourceReader.ReadInt32(241272) Then
+                    TextSetter.Invoke(Me.lblHeader, InstanceHolder095.Evaluate(StringTable2.GetString(303845), RecordStore.Product.HeaderText1, StringTable2.GetString(24774)))
                     Holder0452.Invoke(Me.lblHeader, SharedHolder015.Evaluate(StringTable2.GetString(295511), ResourceReader.ReadSingle(241276)))
                 End If
             End If
             ' Unlike the header, the footer has no second check on its text once the option is on.
-            If RecordStore.Defaults.ShowFooter Then
-                TextSetter.Invoke(Me.lblFooter, InstanceHolder095.Evaluate(StringTable2.GetString(303845), RecordStore.Defaults.FooterText, StringTable2.GetString(24774)))
+            If RecordStore.Product.ShowFooter Then
+                TextSetter.Invoke(Me.lblFooter, InstanceHolder095.Evaluate(StringTable2.GetString(303845), RecordStore.Product.FooterText, StringTable2.GetString(24774)))
                 Holder0452.Invoke(Me.lblFooter, SharedHolder015.Evaluate(StringTable2.GetString(295511), ResourceReader.ReadSingle(241280)))
             End If
             ' The header date needs both the stored default and the form's date box. lblDate below
             ' needs only the form's date box.
-            If RecordStore.Defaults.ShowDate Then
-                If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkShowDate) Then
-                    TextSetter.Invoke(Me.lblHeaderDate, SlotHolder026.Evaluate(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceForm.dtpReceiptDate), StringTable2.GetString(22572)))
+            If RecordStore.Product.ShowDate Then
+                If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox) Then
+                    TextSetter.Invoke(Me.lblHeaderDate, SlotHolder026.Evaluate(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker), StringTable2.GetString(22572)))
                     Holder0452.Invoke(Me.lblHeaderDate, SharedHolder015.Evaluate(StringTable2.GetString(295511), ResourceReader.ReadSingle(241284)))
                 End If
             End If
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkShowDate) Then
-                TextSetter.Invoke(Me.lblDate, SlotHolder026.Evaluate(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceForm.dtpReceiptDate), StringTable2.GetString(22572)))
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox) Then
+                TextSetter.Invoke(Me.lblDate, SlotHolder026.Evaluate(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker), StringTable2.GetString(22572)))
                 Holder0452.Invoke(Me.lblDate, SharedHolder015.Evaluate(StringTable2.GetString(295511), ResourceReader.ReadSingle(241288)))
             End If
         End With
 
         ' Company name, payment info and address are set on every path, including when the amounts
         ' are blanked.
-        TextSetter.Invoke(Me.lblCompanyName, DayHolder.Evaluate("", RecordStore.Defaults.CompanyName))
+        TextSetter.Invoke(Me.lblCompanyName, DayHolder.Evaluate("", RecordStore.Product.CompanyName))
         ' This reads the same payment combo as the balance step above, but the two tests compare
         ' it against different stored values.
-        Dim paymentMode As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cbPaymentMode)
+        Dim paymentMode As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._payMethodComboBox)
         If paymentMode = ResourceReader.ReadInt32(241292) Then
-            TextSetter.Invoke(Me.lblPaymentInfo, InstanceHolder095.Evaluate(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentInfo), StringTable2.GetString(10647)))
+            TextSetter.Invoke(Me.lblPaymentInfo, InstanceHolder095.Evaluate(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCheckDetails), StringTable2.GetString(10647)))
         Else
-            TextSetter.Invoke(Me.lblPaymentInfo, InstanceHolder095.Evaluate(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentInfo), StringTable2.GetString(10647)))
+            TextSetter.Invoke(Me.lblPaymentInfo, InstanceHolder095.Evaluate(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCheckDetails), StringTable2.GetString(10647)))
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtCompanyAddress, DayHolder.Evaluate("", SelfHolder042.Evaluate(RecordStore.Defaults.CompanyAddress)))
+        ProtectedSelfHolder040.Invoke(Me.txtCompanyAddress, DayHolder.Evaluate("", SelfHolder042.Evaluate(RecordStore.Product.Address)))
 
         ' The layout index is shifted by a stored offset before matching. Results 0 to 2 take the
         ' first set of label visibilities and all other results take the second.
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cbLayout) - ResourceReader.ReadInt32(241296)
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._printFormatComboBox) - ResourceReader.ReadInt32(241296)
             Case 0, 1, 2
                 Holder009.Invoke(Me.lblExtra1, ResourceReader.ReadInt32(241300) <> 0)
                 Holder009.Invoke(Me.lblExtra2, ResourceReader.ReadInt32(241304) <> 0)

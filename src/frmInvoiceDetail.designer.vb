@@ -193,6 +193,11 @@ Partial Class frmInvoiceDetail
     Friend WithEvents txtWarehouseName As System.Windows.Forms.TextBox
     Friend WithEvents txtWithholdingAmount As System.Windows.Forms.TextBox
     Friend WithEvents UseLocalLayout As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowPrices As System.Windows.Forms.CheckBox
+    Friend WithEvents BlankText As System.Windows.Forms.TextBox
+    Friend WithEvents txtAdvancePaid As System.Windows.Forms.TextBox
+    Friend WithEvents dtpChequeDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtChequeNumber As System.Windows.Forms.TextBox
     Friend WithEvents col_Qty As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_UnitPrice As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_GrossValue As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -522,6 +527,11 @@ Partial Class frmInvoiceDetail
         Me.txtWarehouseName = New System.Windows.Forms.TextBox()
         Me.txtWithholdingAmount = New System.Windows.Forms.TextBox()
         Me.UseLocalLayout = New System.Windows.Forms.CheckBox()
+        Me.chkShowPrices = New System.Windows.Forms.CheckBox()
+        Me.BlankText = New System.Windows.Forms.TextBox()
+        Me.txtAdvancePaid = New System.Windows.Forms.TextBox()
+        Me.dtpChequeDate = New System.Windows.Forms.DateTimePicker()
+        Me.txtChequeNumber = New System.Windows.Forms.TextBox()
         Me.col_Qty = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.col_UnitPrice = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.col_GrossValue = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -953,6 +963,11 @@ Partial Class frmInvoiceDetail
         Me.LayoutPanel.Controls.Add(Me.txtWarehouseName)
         Me.LayoutPanel.Controls.Add(Me.txtWithholdingAmount)
         Me.LayoutPanel.Controls.Add(Me.UseLocalLayout)
+        Me.LayoutPanel.Controls.Add(Me.chkShowPrices)
+        Me.LayoutPanel.Controls.Add(Me.BlankText)
+        Me.LayoutPanel.Controls.Add(Me.txtAdvancePaid)
+        Me.LayoutPanel.Controls.Add(Me.dtpChequeDate)
+        Me.LayoutPanel.Controls.Add(Me.txtChequeNumber)
         '
         '_closeButton
         '
@@ -2732,6 +2747,33 @@ Partial Class frmInvoiceDetail
         Me.UseLocalLayout.Text = "UseLocalLayout"
         Me.UseLocalLayout.Name = "UseLocalLayout"
         Me.UseLocalLayout.TabIndex = 304
+        '
+        'chkShowPrices
+        '
+        Me.chkShowPrices.AutoSize = True
+        Me.chkShowPrices.Text = "chkShowPrices"
+        Me.chkShowPrices.Name = "chkShowPrices"
+        Me.chkShowPrices.TabIndex = 305
+        '
+        'BlankText
+        '
+        Me.BlankText.Name = "BlankText"
+        Me.BlankText.TabIndex = 306
+        '
+        'txtAdvancePaid
+        '
+        Me.txtAdvancePaid.Name = "txtAdvancePaid"
+        Me.txtAdvancePaid.TabIndex = 307
+        '
+        'dtpChequeDate
+        '
+        Me.dtpChequeDate.Name = "dtpChequeDate"
+        Me.dtpChequeDate.TabIndex = 308
+        '
+        'txtChequeNumber
+        '
+        Me.txtChequeNumber.Name = "txtChequeNumber"
+        Me.txtChequeNumber.TabIndex = 309
         '
         'frmInvoiceDetail
         '

@@ -162,6 +162,8 @@ Namespace Global.Support
             ''' </summary>
             Public CompanyName, Website, Street, Area, Provincia, LogoFile, StampFile, SealFile, BookPageTag, Mode, HeaderLine1, HeaderLine2, HeaderText1, HeaderText2, BillHeader1, BillHeader2, BillFooter1, FooterText, FooterMessage, BelriRiaware, Pie, ReceiptNote, ReceiptNotes, RegistryNote As String
             Public SlipFormat, PaperSizeOption, DiscountMode, ReceiptMode, RetentionMode As Integer
+            ''' <summary>Whether the receipts print the header and the footer text.</summary>
+            Public ShowHeader, ShowFooter As Boolean
             Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
         End Structure
     End Module
