@@ -109,6 +109,7 @@ Partial Public Class arCoverPage
         Me.Detail.Height = ResourceReader.ReadSingle(157960)
         Me.Detail.KeepTogether = ResourceReader.ReadInt32(157964) <> 0
         Me.Detail.Name = StringTable2.GetString(284577)
+        Me.InitializeCoverFields()
         '
         'Shape1
         '
@@ -438,7 +439,6 @@ Partial Public Class arCoverPage
         '
         Me.Picture1.Height = ResourceReader.ReadSingle(158612)
         Me.Picture1.HyperLink = TextHolder.Value
-        Me.Picture1.Image = CType(resources.GetObject(StringTable2.GetString(307642)), System.IO.Stream)
         Me.Picture1.Left = ResourceReader.ReadSingle(158616)
         Me.Picture1.LineWeight = ResourceReader.ReadSingle(158620)
         Me.Picture1.Name = StringTable2.GetString(307683)

@@ -3,28 +3,32 @@ Option Compare Text
 Partial Public Class arCoverPage
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    Private Const PIPE_SYMBOL As String = "|"
+    Private Const BLANK_SPACE As String = " "
+    Private Const BLANK_STRING As String = ""
+
     ''' <summary>
     ''' Reads the default frmInvoiceDetail instance, so that form must hold the invoice being
     ''' printed.
     ''' </summary>
-    Private Sub FillInvoiceFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillInvoiceFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         Dim sMemo, sBuyer, sDueDate, sNet As String
-        With My.Forms.frmInvoiceDetail
-            lblCustomerName.Text = .cboCustomer.Text
-            If .chkSalesTax.Checked Then
+        With Support.ReportContext.ActiveDocument.InvoiceDetail
+            lblCustomerName.Text = .CustomerComboBox.Text
+            If .ApplyTaxCheckBox.Checked Then
                 txtSalesTaxBase.Visible = True
                 lblSalesTaxBase.Visible = True
             Else
                 txtSalesTaxBase.Visible = False
                 lblSalesTaxBase.Visible = False
             End If
-            txtInvoiceNumberAndDate.Text = Trim(.txtInvoiceNumber.Text)
-            txtPO_No.Text = Trim(.txtMemo.Text)
+            InvoiceIdCover1Box.Text = Trim(._invoiceIdTextBox.Text)
+            txtPO_No.Text = Trim(.NotesTextBox.Text)
 
-            sMemo = Trim(.txtMemo.Text)
+            sMemo = Trim(.NotesTextBox.Text)
             sBuyer = Trim(.txtBuyer.Text)
-            sNet = Trim(.txtNet.Text)
-            sDueDate = Trim(.txtDueDate.Text)
+            sNet = Trim(.PaymentTermsComboBox.Text)
+            sDueDate = Trim(._dateDuePicker.Text)
             If .chkShowBuyerAndNet.Checked = True Then
                 If .chkPipeSeparator.Checked = True Then
                     ' The pipe variant puts no space before the first separator. The buyer
@@ -58,22 +62,22 @@ Partial Public Class arCoverPage
             ' Mid returns an empty string past the end, so a code shorter than five characters
             ' leaves the later boxes blank. Characters after the fifth are dropped. An empty
             ' code leaves the boxes unchanged.
-            If .txtDueDate.Text <> "" Then
-                lblDueDate1.Text = Mid(.txtDueDate.Text, 1, 1)
-                lblDueDate2.Text = Mid(.txtDueDate.Text, 2, 1)
-                lblDueDate3.Text = Mid(.txtDueDate.Text, 3, 1)
-                lblDueDate4.Text = Mid(.txtDueDate.Text, 4, 1)
-                lblDueDate5.Text = Mid(.txtDueDate.Text, 5, 1)
+            If ._dateDuePicker.Text <> "" Then
+                lblDueDate1.Text = Mid(._dateDuePicker.Text, 1, 1)
+                lblDueDate2.Text = Mid(._dateDuePicker.Text, 2, 1)
+                lblDueDate3.Text = Mid(._dateDuePicker.Text, 3, 1)
+                lblDueDate4.Text = Mid(._dateDuePicker.Text, 4, 1)
+                lblDueDate5.Text = Mid(._dateDuePicker.Text, 5, 1)
             End If
             txtShipVia.Text = Trim(.txtShipVia.Text)
         End With
 
-        If My.Forms.frmInvoiceDetail.chkDiscount.Checked Then
+        If Support.ReportContext.ActiveDocument.InvoiceDetail.DiscountCheckBox.Checked Then
             lblDiscount.Visible = True
             txtDiscount.Visible = True
             ' CDbl throws if the discount text is empty or not numeric while the box is
             ' checked. Example: 1234.5 becomes "1,234.50".
-            txtDiscount.Text = Format(CDbl(My.Forms.frmInvoiceDetail.txtDiscount.Text), "#,##0.00")
+            txtDiscount.Text = Format(CDbl(Support.ReportContext.ActiveDocument.InvoiceDetail._discountTextBox.Text), "#,##0.00")
         Else
             lblDiscount.Visible = False
             txtDiscount.Visible = False
@@ -81,10 +85,10 @@ Partial Public Class arCoverPage
         End If
 
         'Invoice Total
-        txtInvoiceTotal.Text = My.Forms.frmInvoiceDetail.lblInvoiceTotal.Text
+        txtInvoiceTotal.Text = Support.ReportContext.ActiveDocument.InvoiceDetail.TotalAmountLabel.Text
     End Sub
 
-    Private Sub OnDetailNoOp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDetailNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.BeforePrint
 
     End Sub
 End Class

@@ -57,6 +57,8 @@ Namespace Global.Support
             Public BarcodeSettings As String
             ''' <summary>The logo's file name, under the program's data folder.</summary>
             Public LogoFile As String
+            ''' <summary>Company address and phone on the invoice cover page in the English layout.</summary>
+            Public UseEnglish As Boolean
         End Structure
 
         Public Structure ReceiptRecord

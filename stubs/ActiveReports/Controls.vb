@@ -119,6 +119,18 @@ Namespace DataDynamics.ActiveReports
         End Sub
     End Class
 
+    ''' <summary>A rich text box; its text is drawn as plain text.</summary>
+    Public Class RichTextBox
+        Inherits ARControl
+
+        Public Property Text As String = ""
+        Public Property Font As Font
+
+        Friend Overrides Sub Draw(ByVal page As Page, ByVal x As Single, ByVal y As Single)
+            page.Items.Add(TextStyle.Parse("", Font, VerticalTextAlignment.Top).Item(Text, Bounds(x, y), True))
+        End Sub
+    End Class
+
     Public Class ReportInfo
         Inherits ARControl
 
