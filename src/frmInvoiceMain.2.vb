@@ -12,12 +12,12 @@ Partial Public Class frmInvoiceMain
     ''' Rebuilds the invoice grid only when the shared update flag was already set on entry, then
     ''' resets the shared state from the constant table.
     ''' </summary>
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If DatabaseModule.IsUpdating Then
             ' DatabaseModule.LongValue is read here, before the assignment below overwrites it, so
             ' the table is built from the value left by the earlier change.
-            GridBinder.Attach(InvoiceGrid, BuildInvoiceTable2(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
-            Call InitializeInvoiceGrid()
+            GridBinder.Attach(DataGridsm, BuildInvoiceTable(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
+            Call InitializeInvoiceGrid2()
             SlotHolder023.Attach(Me)
         End If
         DatabaseModule.LongValue = ConstantTable.ReadInt32(74928)
@@ -26,12 +26,12 @@ Partial Public Class frmInvoiceMain
         DatabaseModule.IsUpdating = ConstantTable.ReadInt32(74936) <> 0
     End Sub
 
-    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
-        Call CheckUpdate_Bill(Me)
-        Call unSelectToolMain(Me)
+    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Call SlotHolder062.Invoke(Me)
+        Call XericHolder.Invoke(Me)
     End Sub
 
-    Private Sub OnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             ' Select Case runs only the first matching case, so if two table entries hold the same
             ' key only the earlier handler runs. A key with no match is ignored.
@@ -40,11 +40,11 @@ Partial Public Class frmInvoiceMain
             Case ConstantTable.ReadInt32(74944)
                 Call LoadInvoiceData(sender, e)
             Case ConstantTable.ReadInt32(74948)
-                Call SaveInvoice(sender, e)
+                Call SaveInvoice2(sender, e)
             Case ConstantTable.ReadInt32(74952)
                 StockTracker2.Attach(e, ConstantTable.ReadInt32(74956) <> 0)
             Case ConstantTable.ReadInt32(74960)
-                Call HandleSaveClick(sender, e)
+                Call SaveAndOpenExportedFile(sender, e)
             Case ConstantTable.ReadInt32(74964)
                 FormCloser.Attach(Me)
         End Select
@@ -54,7 +54,7 @@ Partial Public Class frmInvoiceMain
     ''' <summary>
     ''' Applies display defaults to the form, the search controls and the invoice grid.
     ''' </summary>
-    Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CByte throws OverflowException if the stored value lies outside 0 to 255.
         FuelHolder.Run(LocaleHolder.Run(StringTable2.GetString(538), ConstantTable.ReadSingle(74968), CType(ConstantTable.ReadInt32(74972), System.Drawing.FontStyle), CType(ConstantTable.ReadInt32(74976), System.Drawing.GraphicsUnit), CByte(ConstantTable.ReadInt32(74980))))
         Holder049.Attach(Me, ConstantTable.ReadInt32(74984) <> 0)
@@ -63,11 +63,11 @@ Partial Public Class frmInvoiceMain
         DimensionHolder.Attach(Me, CType(ConstantTable.ReadInt32(74996), System.Windows.Forms.FormBorderStyle))
         CurrencyHolder.Attach(Me, StringTable2.GetString(27277))
         DatabaseModule.IsUpdating = ConstantTable.ReadInt32(75000) <> 0
-        ModuleHolder.Attach(SearchDateControl, "")
-        AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(SearchDateControl) + InstanceHolder021.Attach(SearchDateControl) + ConstantTable.ReadInt32(75004))
-        Holder043.Attach(FirstInputControl)
-        Call InitializeInvoiceGrid()
-        DiscountRule.Attach(InvoiceDateControl, YearEndHolder.Run())
+        ModuleHolder.Attach(txtSearch, "")
+        AddressHolder.Attach(chkSearchProduct, CompanyHolder.Attach(txtSearch) + InstanceHolder021.Attach(txtSearch) + ConstantTable.ReadInt32(75004))
+        Holder043.Attach(txtSearch)
+        Call InitializeInvoiceGrid2()
+        DiscountRule.Attach(LabelX1, YearEndHolder.Run())
     End Sub
 
 #End Region

@@ -30,7 +30,7 @@ Partial Public Class frmInvoiceMain
         Dim dcDate As DataColumn = _invoiceTable.Columns.Add("", GetType(Date))
 
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
         recordCount = 0
         While DatabaseModule.Reader.Read()
@@ -54,10 +54,10 @@ Partial Public Class frmInvoiceMain
         Dim focused As Boolean = txtSearch.Focus()
         lblRecordCount.Text = "" & CStr(recordCount) & ""
         lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 5
-        tlInvoiceList.OptionsBehavior.Editable = False
+        dgv.OptionsBehavior.Editable = False
         btnEdit.Enabled = True
         btnEdit.Enabled = True
-        btnDelete.Enabled = True
+        btnRemove.Enabled = True
 
         Return _invoiceTable
     End Function

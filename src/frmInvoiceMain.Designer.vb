@@ -1,6 +1,46 @@
 Partial Class frmInvoiceMain
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents tlbMain As DevComponents.DotNetBar.Metro.MetroToolbar
+    Friend WithEvents lblNotes As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnAdd As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnEdit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnRemove As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnClearForm As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPreviousInv As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnNextInv As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSearch As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSend As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSendMail As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSendSMS As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSendWhatsApp As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPrintReceipt As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnReturn As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCloud As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnFullCloudBackUp As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnFullCloudRestore As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnShowDesign As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAccessCtrl As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents saveRMenu As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnExit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents pnlMain As System.Windows.Forms.GroupBox
+    Friend WithEvents pnlTop As System.Windows.Forms.GroupBox
+    Friend WithEvents btnFilter As System.Windows.Forms.Button
+    Friend WithEvents dtFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblFrom As System.Windows.Forms.Label
+    Friend WithEvents dtTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblTo As System.Windows.Forms.Label
+    Friend WithEvents chkPaid As System.Windows.Forms.CheckBox
+    Friend WithEvents DataGridsm As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dgv As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnSearchNumber As System.Windows.Forms.Button
+    Friend WithEvents lblSearch As System.Windows.Forms.Label
+    Friend WithEvents txtMobileNum As System.Windows.Forms.Label
+    Friend WithEvents lblInfo As System.Windows.Forms.Label
+    Friend WithEvents ChkGroupMode As System.Windows.Forms.CheckBox
+    Friend WithEvents pnlProgress As System.Windows.Forms.Panel
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmInvoiceMain))
@@ -43,6 +83,12 @@ Partial Class frmInvoiceMain
         Me.lblSearch = New System.Windows.Forms.Label()
         Me.txtMobileNum = New System.Windows.Forms.Label()
         Me.txtSearch = New System.Windows.Forms.TextBox()
+        Me.lblRecordCount = New System.Windows.Forms.Label()
+        Me.lblInfo = New System.Windows.Forms.Label()
+        Me.LabelX1 = New DevComponents.DotNetBar.LabelX()
+        Me.chkSearchProduct = New System.Windows.Forms.CheckBox()
+        Me.ChkGroupMode = New System.Windows.Forms.CheckBox()
+        Me.pnlProgress = New System.Windows.Forms.Panel()
         Me.tlbMain.SuspendLayout()
         Me.pnlMain.SuspendLayout()
         Me.pnlTop.SuspendLayout()
@@ -93,7 +139,6 @@ Partial Class frmInvoiceMain
         'btnAdd
         '
         Me.btnAdd.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAdd.Image = CType(resources.GetObject("btnAdd.Image"), System.Drawing.Image)
         Me.btnAdd.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.Text = "     Add" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "(F2)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
@@ -102,7 +147,6 @@ Partial Class frmInvoiceMain
         'btnEdit
         '
         Me.btnEdit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnEdit.Image = CType(resources.GetObject("btnEdit.Image"), System.Drawing.Image)
         Me.btnEdit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.Text = " Edit" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "(F2)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
@@ -112,7 +156,6 @@ Partial Class frmInvoiceMain
         '
         Me.btnRemove.BeginGroup = True
         Me.btnRemove.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnRemove.Image = CType(resources.GetObject("btnRemove.Image"), System.Drawing.Image)
         Me.btnRemove.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnRemove.Name = "btnRemove"
         Me.btnRemove.Text = "  Delete"
@@ -120,7 +163,6 @@ Partial Class frmInvoiceMain
         'btnClearForm
         '
         Me.btnClearForm.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnClearForm.Image = CType(resources.GetObject("btnClearForm.Image"), System.Drawing.Image)
         Me.btnClearForm.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnClearForm.Name = "btnClearForm"
         Me.btnClearForm.Text = "  New"
@@ -128,7 +170,6 @@ Partial Class frmInvoiceMain
         'btnRefresh
         '
         Me.btnRefresh.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnRefresh.Image = CType(resources.GetObject("btnRefresh.Image"), System.Drawing.Image)
         Me.btnRefresh.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnRefresh.Name = "btnRefresh"
         Me.btnRefresh.Text = "  Refresh"
@@ -137,7 +178,6 @@ Partial Class frmInvoiceMain
         '
         Me.btnPrint.BeginGroup = True
         Me.btnPrint.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.Text = "   Print"
@@ -146,7 +186,6 @@ Partial Class frmInvoiceMain
         '
         Me.btnPreviousInv.BeginGroup = True
         Me.btnPreviousInv.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPreviousInv.Image = CType(resources.GetObject("btnPreviousInv.Image"), System.Drawing.Image)
         Me.btnPreviousInv.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPreviousInv.Name = "btnPreviousInv"
         Me.btnPreviousInv.SubItemsExpandWidth = 12
@@ -156,7 +195,6 @@ Partial Class frmInvoiceMain
         '
         Me.btnNextInv.BeginGroup = True
         Me.btnNextInv.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnNextInv.Image = CType(resources.GetObject("btnNextInv.Image"), System.Drawing.Image)
         Me.btnNextInv.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNextInv.Name = "btnNextInv"
         Me.btnNextInv.SubItemsExpandWidth = 12
@@ -166,7 +204,6 @@ Partial Class frmInvoiceMain
         '
         Me.btnSearch.BeginGroup = True
         Me.btnSearch.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSearch.Image = CType(resources.GetObject("btnSearch.Image"), System.Drawing.Image)
         Me.btnSearch.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSearch.Name = "btnSearch"
         Me.btnSearch.Text = "   Search"
@@ -178,7 +215,6 @@ Partial Class frmInvoiceMain
         Me.btnSend.BeginGroup = True
         Me.btnSend.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnSend.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSend.Image = CType(resources.GetObject("btnSend.Image"), System.Drawing.Image)
         Me.btnSend.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSend.Name = "btnSend"
         Me.btnSend.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnSendMail, Me.btnSendSMS, Me.btnSendWhatsApp, Me.btnPrintReceipt, Me.btnReturn})
@@ -187,31 +223,26 @@ Partial Class frmInvoiceMain
         '
         'btnSendMail
         '
-        Me.btnSendMail.Image = CType(resources.GetObject("btnSendMail.Image"), System.Drawing.Image)
         Me.btnSendMail.Name = "btnSendMail"
         Me.btnSendMail.Text = " EMail"
         '
         'btnSendSMS
         '
-        Me.btnSendSMS.Image = CType(resources.GetObject("btnSendSMS.Image"), System.Drawing.Image)
         Me.btnSendSMS.Name = "btnSendSMS"
         Me.btnSendSMS.Text = "  SMS"
         '
         'btnSendWhatsApp
         '
-        Me.btnSendWhatsApp.Image = CType(resources.GetObject("btnSendWhatsApp.Image"), System.Drawing.Image)
         Me.btnSendWhatsApp.Name = "btnSendWhatsApp"
         Me.btnSendWhatsApp.Text = "   WhatsApp"
         '
         'btnPrintReceipt
         '
-        Me.btnPrintReceipt.Image = CType(resources.GetObject("btnPrintReceipt.Image"), System.Drawing.Image)
         Me.btnPrintReceipt.Name = "btnPrintReceipt"
         Me.btnPrintReceipt.Text = "  Print Receipt"
         '
         'btnReturn
         '
-        Me.btnReturn.Image = CType(resources.GetObject("btnReturn.Image"), System.Drawing.Image)
         Me.btnReturn.Name = "btnReturn"
         Me.btnReturn.Text = "Sales" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Return"
         '
@@ -219,7 +250,6 @@ Partial Class frmInvoiceMain
         '
         Me.btnCloud.BeginGroup = True
         Me.btnCloud.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnCloud.Image = CType(resources.GetObject("btnCloud.Image"), System.Drawing.Image)
         Me.btnCloud.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnCloud.Name = "btnCloud"
         Me.btnCloud.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.Both
@@ -230,7 +260,6 @@ Partial Class frmInvoiceMain
         'btnFullCloudBackUp
         '
         Me.btnFullCloudBackUp.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnFullCloudBackUp.Image = CType(resources.GetObject("btnFullCloudBackUp.Image"), System.Drawing.Image)
         Me.btnFullCloudBackUp.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFullCloudBackUp.Name = "btnFullCloudBackUp"
         Me.btnFullCloudBackUp.Text = "BackUp"
@@ -238,7 +267,6 @@ Partial Class frmInvoiceMain
         'btnFullCloudRestore
         '
         Me.btnFullCloudRestore.Enabled = False
-        Me.btnFullCloudRestore.Image = CType(resources.GetObject("btnFullCloudRestore.Image"), System.Drawing.Image)
         Me.btnFullCloudRestore.Name = "btnFullCloudRestore"
         Me.btnFullCloudRestore.Text = "Restore"
         '
@@ -246,7 +274,6 @@ Partial Class frmInvoiceMain
         '
         Me.btnShowDesign.BeginGroup = True
         Me.btnShowDesign.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnShowDesign.Image = CType(resources.GetObject("btnShowDesign.Image"), System.Drawing.Image)
         Me.btnShowDesign.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnShowDesign.Name = "btnShowDesign"
         Me.btnShowDesign.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnAccessCtrl, Me.saveRMenu})
@@ -257,14 +284,12 @@ Partial Class frmInvoiceMain
         'btnAccessCtrl
         '
         Me.btnAccessCtrl.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAccessCtrl.Image = CType(resources.GetObject("btnAccessCtrl.Image"), System.Drawing.Image)
         Me.btnAccessCtrl.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAccessCtrl.Name = "btnAccessCtrl"
         Me.btnAccessCtrl.Text = "   Access"
         '
         'saveRMenu
         '
-        Me.saveRMenu.Image = CType(resources.GetObject("saveRMenu.Image"), System.Drawing.Image)
         Me.saveRMenu.Name = "saveRMenu"
         Me.saveRMenu.Text = "Save Font"
         '
@@ -272,7 +297,6 @@ Partial Class frmInvoiceMain
         '
         Me.btnExit.BeginGroup = True
         Me.btnExit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnExit.Image = CType(resources.GetObject("btnExit.Image"), System.Drawing.Image)
         Me.btnExit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnExit.Name = "btnExit"
         Me.btnExit.Text = "   Exit"
@@ -289,6 +313,12 @@ Partial Class frmInvoiceMain
         Me.pnlMain.Controls.Add(Me.lblSearch)
         Me.pnlMain.Controls.Add(Me.txtMobileNum)
         Me.pnlMain.Controls.Add(Me.txtSearch)
+        Me.pnlMain.Controls.Add(Me.lblRecordCount)
+        Me.pnlMain.Controls.Add(Me.lblInfo)
+        Me.pnlMain.Controls.Add(Me.LabelX1)
+        Me.pnlMain.Controls.Add(Me.chkSearchProduct)
+        Me.pnlMain.Controls.Add(Me.ChkGroupMode)
+        Me.pnlMain.Controls.Add(Me.pnlProgress)
         Me.pnlMain.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.pnlMain.Location = New System.Drawing.Point(71, 0)
         Me.pnlMain.Name = "pnlMain"
@@ -320,7 +350,6 @@ Partial Class frmInvoiceMain
         Me.btnFilter.FlatAppearance.BorderColor = System.Drawing.Color.White
         Me.btnFilter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnFilter.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.btnFilter.Image = CType(resources.GetObject("btnFilter.Image"), System.Drawing.Image)
         Me.btnFilter.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnFilter.Location = New System.Drawing.Point(232, 22)
         Me.btnFilter.Name = "btnFilter"
@@ -426,7 +455,6 @@ Partial Class frmInvoiceMain
         'btnSearchNumber
         '
         Me.btnSearchNumber.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSearchNumber.Image = CType(resources.GetObject("btnSearchNumber.Image"), System.Drawing.Image)
         Me.btnSearchNumber.Location = New System.Drawing.Point(590, 36)
         Me.btnSearchNumber.Name = "btnSearchNumber"
         Me.btnSearchNumber.Size = New System.Drawing.Size(18, 18)
@@ -462,6 +490,51 @@ Partial Class frmInvoiceMain
         Me.txtSearch.Size = New System.Drawing.Size(583, 21)
         Me.txtSearch.TabIndex = 1
         '
+        'lblRecordCount
+        '
+        Me.lblRecordCount.AutoSize = True
+        Me.lblRecordCount.Location = New System.Drawing.Point(4, 62)
+        Me.lblRecordCount.Name = "lblRecordCount"
+        Me.lblRecordCount.TabIndex = 511
+        '
+        'lblInfo
+        '
+        Me.lblInfo.AutoSize = True
+        Me.lblInfo.Location = New System.Drawing.Point(120, 62)
+        Me.lblInfo.Name = "lblInfo"
+        Me.lblInfo.TabIndex = 512
+        '
+        'LabelX1
+        '
+        Me.LabelX1.Location = New System.Drawing.Point(240, 58)
+        Me.LabelX1.Name = "LabelX1"
+        Me.LabelX1.Size = New System.Drawing.Size(200, 20)
+        Me.LabelX1.TabIndex = 513
+        '
+        'chkSearchProduct
+        '
+        Me.chkSearchProduct.AutoSize = True
+        Me.chkSearchProduct.Location = New System.Drawing.Point(620, 44)
+        Me.chkSearchProduct.Name = "chkSearchProduct"
+        Me.chkSearchProduct.TabIndex = 514
+        Me.chkSearchProduct.UseVisualStyleBackColor = True
+        '
+        'ChkGroupMode
+        '
+        Me.ChkGroupMode.AutoSize = True
+        Me.ChkGroupMode.Location = New System.Drawing.Point(620, 60)
+        Me.ChkGroupMode.Name = "ChkGroupMode"
+        Me.ChkGroupMode.TabIndex = 515
+        Me.ChkGroupMode.UseVisualStyleBackColor = True
+        '
+        'pnlProgress
+        '
+        Me.pnlProgress.Location = New System.Drawing.Point(450, 58)
+        Me.pnlProgress.Name = "pnlProgress"
+        Me.pnlProgress.Size = New System.Drawing.Size(160, 20)
+        Me.pnlProgress.TabIndex = 516
+        Me.pnlProgress.Visible = False
+        '
         'frmInvoiceMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -470,7 +543,6 @@ Partial Class frmInvoiceMain
         Me.Controls.Add(Me.pnlMain)
         Me.Controls.Add(Me.tlbMain)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
         Me.Name = "frmInvoiceMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -35,7 +35,7 @@ Partial Public Class frmInvoiceMain
     Friend WithEvents btnReportPaidStatus As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents itemClose As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents btnRefresh As System.Windows.Forms.Button
+    Friend WithEvents btnRefresh As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents lblRecordCount As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents txtSearch As System.Windows.Forms.TextBox
