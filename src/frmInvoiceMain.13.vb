@@ -23,22 +23,22 @@ Partial Public Class frmInvoiceMain
         Dim col As New GridColumn
         ' The grid must already hold this column; ColumnByFieldName returns Nothing otherwise, and
         ' the next line then throws.
-        col = dgv.Columns.ColumnByFieldName(BaseProductsGridFieldNames.GroupEnabled)
+        col = dgv.Columns.ColumnByFieldName(Support.BaseProductsGridFieldNames.GroupEnabled)
         col.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Custom
-        col.SummaryItem.FieldName = BaseProductsGridFieldNames.GroupDueAmount
-        Dim groupItem As GridGroupSummaryItem = dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupEnabled)
+        col.SummaryItem.FieldName = Support.BaseProductsGridFieldNames.GroupDueAmount
+        Dim groupItem As GridGroupSummaryItem = dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, Support.BaseProductsGridFieldNames.GroupEnabled)
 
         col_GrofitInSalePercent = New GridColumn
-        col_GrofitInSalePercent = dgv.Columns.ColumnByFieldName(BaseProductsGridFieldNames.GroupProductProfit)
+        col_GrofitInSalePercent = dgv.Columns.ColumnByFieldName(Support.BaseProductsGridFieldNames.GroupProductProfit)
         col_GrofitInSalePercent.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Custom
-        col_GrofitInSalePercent.SummaryItem.FieldName = BaseProductsGridFieldNames.GroupProductProfit
-        Dim groupItem_Profit As GridGroupSummaryItem = dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupProductProfit)
+        col_GrofitInSalePercent.SummaryItem.FieldName = Support.BaseProductsGridFieldNames.GroupProductProfit
+        Dim groupItem_Profit As GridGroupSummaryItem = dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, Support.BaseProductsGridFieldNames.GroupProductProfit)
 
         Dim col_PriceWithVatBuy As New GridColumn
-        col_PriceWithVatBuy = dgv.Columns.ColumnByFieldName(BaseProductsGridFieldNames.GroupPriceWithVatBuy)
+        col_PriceWithVatBuy = dgv.Columns.ColumnByFieldName(Support.BaseProductsGridFieldNames.GroupPriceWithVatBuy)
         col_PriceWithVatBuy.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Custom
-        col_PriceWithVatBuy.SummaryItem.FieldName = BaseProductsGridFieldNames.GroupPriceWithVatBuy
-        Dim groupItem_PriceWithVatBuy As GridGroupSummaryItem = dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupPriceWithVatBuy)
+        col_PriceWithVatBuy.SummaryItem.FieldName = Support.BaseProductsGridFieldNames.GroupPriceWithVatBuy
+        Dim groupItem_PriceWithVatBuy As GridGroupSummaryItem = dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, Support.BaseProductsGridFieldNames.GroupPriceWithVatBuy)
 
     End Sub
 

@@ -66,7 +66,7 @@ Partial Public Class frmInvoiceMain
     ''' Any nonzero value turns this on. It is read once per form instance, before
     ''' InitializeComponent runs, so it does not change while the form is open.
     ''' </summary>
-    Private _featureEnabled As Boolean = ConstantTable.ReadInt32(78848) <> 0
+    Private _featureEnabled As Boolean = Support.ConstantTable.ReadInt32(78848) <> 0
 
     ''' <summary>
     ''' Each form instance builds its own helpers. Field initializers run before

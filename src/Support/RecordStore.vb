@@ -59,6 +59,8 @@ Namespace Global.Support
             Public LogoFile As String
             ''' <summary>Company address and phone on the invoice cover page in the English layout.</summary>
             Public UseEnglish As Boolean
+            ''' <summary>The batch type whose invoices the invoice list shows.</summary>
+            Public BatchType As Integer
         End Structure
 
         Public Structure ReceiptRecord

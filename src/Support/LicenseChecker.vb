@@ -1,0 +1,10 @@
+Namespace Global.Support
+Friend NotInheritable Class LicenseChecker
+    ''' <summary>
+    ''' The table's columns.
+    ''' </summary>
+    Friend Shared Function Invoke(ByVal table As DataTable) As DataColumnCollection
+        Return table.Columns
+    End Function
+End Class
+End Namespace
