@@ -11,15 +11,15 @@ Partial Public Class frmReceivedMain
     Friend WithEvents ThirdLabel As System.Windows.Forms.Label
     Friend WithEvents SaleCustomerItem As DevComponents.DotNetBar.ButtonItem
 
-    Private Sub HandleLoad(sender As Object, e As EventArgs)
+    Private Sub HandleLoad(sender As Object, e As EventArgs) Handles Me.Activated
         ' Reloads only on the first call or after the name or customer code has changed; later
         ' calls with all flags clear leave the lists as they are.
         If (isActive = False Or isChangeName Or isChangeCodeCust) Then 'hỗ trợ chức năng chuyển nhóm ncc
             ' The product filter applies only when the box is ticked and the product text is not
             ' blank; otherwise the search uses the dates alone.
-            SearchByCode(DateBeginPicker.Value, DateEndPicker.Value, SearchProductCheckBox.Checked And (Trim(txtProduct.Text) <> ""))
+            SearchByCode(FilterStartDateTimePicker.Value, FilterEndDateTimePicker.Value, ApplicationCheckBox.Checked And (Trim(FilterTB.Text) <> ""))
             LoadReceivedFirst()
-            LoadInventoryData()
+            GroupAllData()
         End If
         ' These flags are cleared after every call, so the next call skips the reload until one of
         ' them is set again.
@@ -29,46 +29,46 @@ Partial Public Class frmReceivedMain
         isChangeName = False
     End Sub
 
-    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Global.Support.SlotHolder062.Attach(Me)
-        CloseOtherForm(Me)
+        Support.XericHolder.Invoke(Me)
     End Sub
 
-    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' KeyData includes modifier bits, so Shift+F1 or Ctrl+F5 match no case.
         Dim KeyPress As Keys = CType(e.KeyData, Keys)
         Select Case KeyPress
             Case Keys.F1
-                txtProduct.Focus()
+                FilterTB.Focus()
             Case Keys.F2
-                FindBarcodeProduct(txtProduct, e)
+                FindBarcodeProduct(FilterTB, e)
             Case Keys.F3
-                LoadFromSale(txtProduct, e)
+                btnEdit_Click(FilterTB, e)
             Case Keys.F4
-                cmdAddProcess_Click(Nothing, e)
+                btnCreate_Click(Nothing, e)
             Case Keys.F5
-                LoadReceivedGrid(Nothing, Nothing)
+                btnRefresh_Click(Nothing, Nothing)
             Case Keys.F11
-                btnSave_Click(Nothing, Nothing)
+                SaveReceivedRecord(Nothing, Nothing)
             Case Keys.F9
-                cmdCloseForm_Click(Nothing, Nothing)
+                ConfirmClose(Nothing, Nothing)
         End Select
     End Sub
 
-    Private Sub ApplyFormSettings(sender As Object, e As EventArgs)
+    Private Sub ApplyFormSettings(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor 'Change mouse cursor
         cDonVi.Items.Clear()
         cDonVi.Items.Add(SP_DON_VI_SUB_STRING.Trim)
         Init_ComboBox()
         ' The grids are set up before any data is loaded into them.
-        Init_Data_Grid_Detail_Sale()
-        Init_Data_Grid_Sale()
-        LoadDataGirdReceive()
-        SearchByCode(DateBeginPicker.Value, DateEndPicker.Value, SearchProductCheckBox.Checked And (Trim(txtProduct.Text) <> "")) 'mặc định tìm kiếm theo ngày
+        InitializeReceivedGrid()
+        Initialize()
+        ConfigureGridColumns()
+        SearchByCode(FilterStartDateTimePicker.Value, FilterEndDateTimePicker.Value, ApplicationCheckBox.Checked And (Trim(FilterTB.Text) <> "")) 'mặc định tìm kiếm theo ngày
         LoadReceivedFirst()
-        LoadInventoryData()
+        GroupAllData()
         SetEditData(ButtonEdit)
-        cboUser.Text = LOGIN_USER_NAME
+        cboUser.Text = Support.DatabaseModule.UserName
         cNhomNCC.Text = ""
         Me.Cursor = Cursors.Arrow 'Change mouse cursor
     End Sub

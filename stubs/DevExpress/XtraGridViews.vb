@@ -67,6 +67,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event MouseDown As MouseEventHandler
         Public Event MouseDoubleClick As MouseEventHandler
         Public Event KeyDown As KeyEventHandler
+        Public Event KeyPress As KeyPressEventHandler
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
@@ -97,6 +98,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler t.MouseDown, Sub(s, e) If grid.MainView Is Me Then RaiseEvent MouseDown(Me, New DXMouseEventArgs(e))
             AddHandler t.MouseDoubleClick, Sub(s, e) If grid.MainView Is Me Then RaiseEvent MouseDoubleClick(Me, New DXMouseEventArgs(e))
             AddHandler t.KeyDown, Sub(s, e) If grid.MainView Is Me Then RaiseEvent KeyDown(Me, e)
+            AddHandler t.KeyPress, Sub(s, e) If grid.MainView Is Me Then RaiseEvent KeyPress(Me, e)
         End Sub
 
         Friend Overrides Sub OnDataSourceChanged()
@@ -410,6 +412,15 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return Nothing
             End Try
         End Function
+
+        ''' <summary>The column of the grid's current cell; Nothing when no cell is current.</summary>
+        Public ReadOnly Property FocusedColumn As GridColumn
+            Get
+                Dim t = Table
+                If t Is Nothing OrElse GridControl.MainView IsNot Me OrElse t.CurrentCell Is Nothing Then Return Nothing
+                Return TryCast(t.Columns(t.CurrentCell.ColumnIndex).Tag, GridColumn)
+            End Get
+        End Property
 
         Public Overrides Property FocusedRowHandle As Integer
             Get
