@@ -65,14 +65,14 @@ Partial Public Class arReceiptA4
     ''' Runs once per fetched record. _intState is never reset here, so the count carries over
     ''' across records for the life of this report instance.
     ''' </summary>
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The step is added before the test, so the record that reaches the limit counts toward
         ' it.
         _intState += ResourceReader.ReadInt32(181676)
         ' The limit comes from the active document's NoOfLinesGrid setting through
         ' KestrelHolder.GetLimit. The test is strict, so a count equal to the limit still takes
         ' the Else branch.
-        If _intState > KestrelHolder.GetLimit(ReportContext.ActiveDocument.sysDoc.NoOfLinesGrid) Then
+        If _intState > KestrelHolder.GetLimit(ReportContext.ActiveDocument.Settings.NoOfLinesGrid) Then
             ' Both branches pass the same fetch arguments. Only the flag differs, and it is true
             ' when the value read is nonzero.
             InstanceHolder015.SetVisible(eArgs, ResourceReader.ReadInt32(181680) <> 0)
@@ -84,7 +84,7 @@ Partial Public Class arReceiptA4
     ''' <summary>
     ''' Either resets _resourceKey to a read value or adds a read step to it.
     ''' </summary>
-    Private Sub AdvancePageCounter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AdvancePageCounter(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PageStart
         ' The inner If gives 1 when _resourceKey is below the read bound and 0 otherwise. That 1
         ' or 0 is compared with a second read value, so the branch depends on both values and not
         ' on the comparison alone.

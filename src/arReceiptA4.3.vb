@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptA4
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub ConfigurePage(sender As Object, e As EventArgs)
+    Private Sub ConfigurePage(sender As Object, e As EventArgs) Handles Me.ReportStart
         With PageSettings
             .Margins.Left = CmToInch(ResourceReader.ReadSingle(181704))
             .Margins.Right = ResourceReader.ReadSingle(181708)
@@ -61,7 +61,7 @@ Partial Public Class arReceiptA4
         lblReceiptTitle.Text = UCase(CStr(My.Forms.frmInvoiceDetail.ReceiptTitle))
     End Sub
 
-    Private Sub FormatDetail(sender As Object, e As EventArgs)
+    Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
         txtRowNumber.Text = _intState & StringTable2.GetString(3425)
         With My.Forms.frmInvoiceDetail
             If CBool(.ShowProductCode) Then

@@ -9,11 +9,11 @@ Partial Public Class arReceiptA4
 
     ''' <summary>
     ''' Handles a report event and fills the header from the open invoice screen through
-    ''' ReportContext.ActiveDocument.Invoice. That object is read without a null check, so an
+    ''' ReportContext.ActiveDocument.InvoiceDetail. That object is read without a null check, so an
     ''' invoice must be open before the report runs. Fields a branch skips keep whatever text or
     ''' visibility they already had.
     ''' </summary>
-    Private Sub FillDetailFields(sender As Object, e As EventArgs)
+    Private Sub FillDetailFields(sender As Object, e As EventArgs) Handles HeaderSection.Format
         Dim phoneLine, faxLine As String
         Dim parts As String()
         Dim invoice As frmInvoiceDetail
@@ -21,13 +21,13 @@ Partial Public Class arReceiptA4
         ' The receipt type is compared against four configured values, and the first match wins.
         ' The employee-name branch runs only when none of them match. If nothing matches and
         ' chkShowEmployee is off, txtEmpName and txtAmountL keep their current text.
-        If ReceiptHolder.Invoke(ReportContext.ActiveDocument.Invoice.cboReceiptType) = ResourceReader.ReadInt32(181972) Then
+        If ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) = ResourceReader.ReadInt32(181972) Then
             TextSetter.Invoke(Me.txtEmpName, StringTable2.GetString(61895))
             TextSetter.Invoke(Me.txtAmountL, StringTable2.GetString(324327))
-        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.Invoice.cboReceiptType) = ResourceReader.ReadInt32(181976) Then
+        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) = ResourceReader.ReadInt32(181976) Then
             TextSetter.Invoke(Me.txtEmpName, StringTable2.GetString(61924))
             TextSetter.Invoke(Me.txtAmountL, StringTable2.GetString(324342))
-        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.Invoice.cboReceiptType) = ResourceReader.ReadInt32(181980) Then
+        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) = ResourceReader.ReadInt32(181980) Then
             TextSetter.Invoke(Me.txtEmpName, StringTable2.GetString(61947))
             ' This is the only receipt type that also changes fonts. Both labels get the same font
             ' name, but each label reads its own size and style entry. The other types leave the
@@ -35,32 +35,32 @@ Partial Public Class arReceiptA4
             Holder0452.Invoke(Me.txtEmpName, FontFactory.Apply(StringTable2.GetString(295511), ResourceReader.ReadSingle(181984), CType(ResourceReader.ReadInt32(181988), FontStyle)))
             TextSetter.Invoke(Me.txtAmountL, StringTable2.GetString(324365))
             Holder0452.Invoke(Me.txtAmountL, FontFactory.Apply(StringTable2.GetString(295511), ResourceReader.ReadSingle(181992), CType(ResourceReader.ReadInt32(181996), FontStyle)))
-        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.Invoice.cboReceiptType) = ResourceReader.ReadInt32(182000) Then
+        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) = ResourceReader.ReadInt32(182000) Then
             TextSetter.Invoke(Me.txtEmpName, StringTable2.GetString(62108))
             TextSetter.Invoke(Me.txtAmountL, StringTable2.GetString(324404))
-        ElseIf BoolConverter.Invoke(ReportContext.ActiveDocument.Invoice.chkShowEmployee) Then
+        ElseIf BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowEmployee) Then
             ' txtAmountL is blanked here, so the amount label does not show next to the employee
             ' name.
             TextSetter.Invoke(Me.txtAmountL, "")
-            TextSetter.Invoke(Me.txtEmpName, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtEmployeeName)))
+            TextSetter.Invoke(Me.txtEmpName, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtEmployeeName)))
         End If
 
         ' lblCheckNumber's visibility changes only when this check holds. Nothing here sets it
         ' back on the other path.
-        If SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtTypeNumber), "", ResourceReader.ReadInt32(182004) <> 0) = ResourceReader.ReadInt32(182008) Then
+        If SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTypeNumber), "", ResourceReader.ReadInt32(182004) <> 0) = ResourceReader.ReadInt32(182008) Then
             Holder009.Invoke(Me.lblCheckNumber, ResourceReader.ReadInt32(182012) <> 0)
         End If
 
         ' _resourceKey decides which reference field is used. The first-reference branch is tested
         ' first. If neither branch matches, txtReference is left unchanged.
-        If (_resourceKey = ResourceReader.ReadInt32(182016)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtFirstReference)), "", ResourceReader.ReadInt32(182020) <> 0) = ResourceReader.ReadInt32(182024), 1, 0) = ResourceReader.ReadInt32(182028)) Then
-            TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtFirstReference))
-        ElseIf (If(_resourceKey = ResourceReader.ReadInt32(182032), 1, 0) = ResourceReader.ReadInt32(182036)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtSecondReference)), "", ResourceReader.ReadInt32(182040) <> 0) = ResourceReader.ReadInt32(182044), 1, 0) = ResourceReader.ReadInt32(182048)) Then
-            TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtSecondReference))
+        If (_resourceKey = ResourceReader.ReadInt32(182016)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstReference)), "", ResourceReader.ReadInt32(182020) <> 0) = ResourceReader.ReadInt32(182024), 1, 0) = ResourceReader.ReadInt32(182028)) Then
+            TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstReference))
+        ElseIf (If(_resourceKey = ResourceReader.ReadInt32(182032), 1, 0) = ResourceReader.ReadInt32(182036)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondReference)), "", ResourceReader.ReadInt32(182040) <> 0) = ResourceReader.ReadInt32(182044), 1, 0) = ResourceReader.ReadInt32(182048)) Then
+            TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondReference))
         End If
 
         If SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)) Then
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.Invoice.chkShowLogo) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
                 InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(182052) <> 0)
                 AssetHolder2.Invoke(Me.picLogo)
@@ -197,9 +197,9 @@ Partial Public Class arReceiptA4
         End If
         ProtectedSelfHolder040.Invoke(Me.txtCompanyNote, DayHolder.Apply("", RecordStore.Product.CompanyNote))
 
-        ' invoice holds the same object as ReportContext.ActiveDocument.Invoice, so the fields
+        ' invoice holds the same object as ReportContext.ActiveDocument.InvoiceDetail, so the fields
         ' below read from that one instance.
-        invoice = ReportContext.ActiveDocument.Invoice
+        invoice = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(Me.txtDescription, SelfHolder042.Apply(Holder045.Invoke(invoice.txtDescription)))
         ' The description goes to both txtDescription and rtbDescription. Only rtbDescription's
         ' visibility is tied to chkShowDescription below.

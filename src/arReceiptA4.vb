@@ -144,6 +144,7 @@ Partial Public Class arReceiptA4
     Dim _intState As Integer
     Dim _doubleState As Double
     Dim _intCounter As Integer
+    Dim _resourceKey As Integer
 
     ''' <summary>
     ''' With Just My Code enabled, the debugger steps over this constructor.

@@ -63,7 +63,7 @@ Partial Public Class arReceiptA401
     ''' Runs once per record fetch. The row counter is what tells the report the records are used
     ''' up, so it must move on every call.
     ''' </summary>
-    Private Sub HandleFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The step size comes from the resource reader. _rowCount only ever grows in this handler,
         ' so nothing here resets it between runs.
         _rowCount += Support.ResourceReader.ReadInt32(185504)
@@ -84,7 +84,7 @@ Partial Public Class arReceiptA401
     ''' <summary>
     ''' Runs at the start of each page and carries one running value across pages.
     ''' </summary>
-    Private Sub HandlePageStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandlePageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' The left side is only ever 1 or 0, so the reset branch can be taken only when the read
         ' value is 1 or 0. For any other value the key always takes the second branch.
         If If(_resourceKey < Support.ResourceReader.ReadInt32(185516), 1, 0) = Support.ResourceReader.ReadInt32(185520) Then

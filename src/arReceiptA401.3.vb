@@ -6,7 +6,7 @@ Imports DataDynamics.ActiveReports.Document
 Partial Public Class arReceiptA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         '-- PageSettings
         With Me.PageSettings
             ' These defaults are set before the paper choice so that print type 2 can narrow the
@@ -75,7 +75,7 @@ Partial Public Class arReceiptA401
         End With
     End Sub
 
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         Me.txtItemNo.Text = CStr(_rowCount) & ""
 
         With frmInvoiceDetail.DefInstance

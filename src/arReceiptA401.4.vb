@@ -3,12 +3,12 @@ Imports Support
 Partial Public Class arReceiptA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub FillReceiptData(sender As System.Object, e As System.EventArgs)
+    Private Sub FillReceiptData(sender As System.Object, e As System.EventArgs) Handles PageFooter1.Format
         ' When this check on the document id holds, only the amount fields are blanked.
         ' Company name, document number, notes and footer text below are still filled for
         ' every receipt.
         If SlotHolder106.Execute(TextConverter.Invoke(Me.txtDocumentId), "", ResourceReader.ReadInt32(185632) <> 0) = ResourceReader.ReadInt32(185636) Then
-            With ReportContext.ActiveDocument.Current
+            With ReportContext.ActiveDocument.InvoiceDetail
                 Call ProtectedSelfHolder040.Invoke(Me.txtTotal, "")
                 Call ProtectedSelfHolder040.Invoke(Me.txtAdvance, "")
                 Call ProtectedSelfHolder040.Invoke(Me.txtBalance, "")
@@ -23,7 +23,7 @@ Partial Public Class arReceiptA401
                 Call ProtectedSelfHolder040.Invoke(Me.txtPaymentTerms, "")
             End With
         Else
-            With ReportContext.ActiveDocument.Current
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ' With amounts hidden, each figure shows the screen's txtEmptyValue instead,
                 ' and the amount in words is left empty.
                 If BoolConverter.Invoke(.chkShowAmounts) Then
@@ -149,14 +149,14 @@ Partial Public Class arReceiptA401
                     ' The VAT line needs both Defaults.ShowVatLine and the screen's VAT
                     ' checkbox. lblVatNumber below depends only on the checkbox, with the same
                     ' text and its own font size.
-                    If BoolConverter.Invoke(ReportContext.ActiveDocument.Current.chkShowVatNumber) Then
-                        Call TextSetter.Invoke(Me.lblVatLine, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.Current.txtVatNumber), StringTable2.GetString(22572)))
+                    If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowVatNumber) Then
+                        Call TextSetter.Invoke(Me.lblVatLine, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtVatNumber), StringTable2.GetString(22572)))
                         Call Holder0452.Invoke(Me.lblVatLine, SharedHolder015.Execute(StringTable2.GetString(295511), ResourceReader.ReadSingle(185792)))
                     End If
                 End If
 
-                If BoolConverter.Invoke(ReportContext.ActiveDocument.Current.chkShowVatNumber) Then
-                    Call TextSetter.Invoke(Me.lblVatNumber, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.Current.txtVatNumber), StringTable2.GetString(22572)))
+                If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowVatNumber) Then
+                    Call TextSetter.Invoke(Me.lblVatNumber, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtVatNumber), StringTable2.GetString(22572)))
                     Call Holder0452.Invoke(Me.lblVatNumber, SharedHolder015.Execute(StringTable2.GetString(295511), ResourceReader.ReadSingle(185796)))
                 End If
             End With
@@ -165,13 +165,13 @@ Partial Public Class arReceiptA401
         ' This and everything below run on both paths of the document-id check.
         Call TextSetter.Invoke(Me.lblCompanyName, DayHolder.Execute("", Defaults.CompanyName))
 
-        Dim documentType As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.Current.cboDocumentType)
+        Dim documentType As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType)
         ' The document type only picks the text placed around the document number; the number
         ' itself comes from the screen either way.
         If documentType = ResourceReader.ReadInt32(185800) Then
-            Call TextSetter.Invoke(Me.lblDocumentNumber, InstanceHolder095.Execute(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.Current.txtDocumentNumber), StringTable2.GetString(10647)))
+            Call TextSetter.Invoke(Me.lblDocumentNumber, InstanceHolder095.Execute(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentNumber), StringTable2.GetString(10647)))
         Else
-            Call TextSetter.Invoke(Me.lblDocumentNumber, InstanceHolder095.Execute(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.Current.txtDocumentNumber), StringTable2.GetString(10647)))
+            Call TextSetter.Invoke(Me.lblDocumentNumber, InstanceHolder095.Execute(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentNumber), StringTable2.GetString(10647)))
         End If
 
         ' This overwrites the blank set in the first branch, so notes print even when the

@@ -10,7 +10,7 @@ Partial Public Class arReceiptA401
     ''' order-dependent: poText and commentText feed into txtDetails, and txtDetails is read back
     ''' before the comments are appended.
     ''' </summary>
-    Private Sub BindInvoiceDetail(sender As Object, e As EventArgs)
+    Private Sub BindInvoiceDetail(sender As Object, e As EventArgs) Handles PageHeader1.Format
         Dim poText As String
         Dim commentText As String
         Dim parts As String()
@@ -20,12 +20,12 @@ Partial Public Class arReceiptA401
         ' StringTable2. In the other branch, cases 3, 4, 6, 7 and 8 take the user's text from
         ' txtCustomTitle instead. In both branches lblCopy gets one of two strings, depending only
         ' on the case.
-        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkStandardTitle), 1, 0) = ResourceReader.ReadInt32(185816)
+        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkStandardTitle), 1, 0) = ResourceReader.ReadInt32(185816)
         If flag Then
             ' The receipt type is shifted by a value read from resources, and only the results 0
             ' to 8 are handled. Any other result falls through with no Case Else, so lblTitle and
             ' lblCopy keep whatever text they already had.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(185820)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(185820)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
@@ -55,7 +55,7 @@ Partial Public Class arReceiptA401
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
             End Select
         Else
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(185824)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(185824)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
@@ -66,40 +66,40 @@ Partial Public Class arReceiptA401
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325644))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
             End Select
         End If
 
         ' Holder009 is called only when the test passes, so lblReference is never switched back
         ' here. On other paths it keeps its designer state.
-        flag = SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference), "", ResourceReader.ReadInt32(185828) <> 0) = ResourceReader.ReadInt32(185832)
+        flag = SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReference), "", ResourceReader.ReadInt32(185828) <> 0) = ResourceReader.ReadInt32(185832)
         If flag Then Holder009.Invoke(lblReference, ResourceReader.ReadInt32(185836) <> 0)
 
         ' Header note 1 is used when _resourceKey matches one resource value and the note's test
         ' passes. Note 2 is tried only when that fails. If neither applies, lblHeaderNote is not
         ' touched and keeps its designed text.
-        flag = (_resourceKey = ResourceReader.ReadInt32(185840)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote1)), "", ResourceReader.ReadInt32(185844) <> 0) = ResourceReader.ReadInt32(185848), 1, 0) = ResourceReader.ReadInt32(185852))
+        flag = (_resourceKey = ResourceReader.ReadInt32(185840)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderNote1)), "", ResourceReader.ReadInt32(185844) <> 0) = ResourceReader.ReadInt32(185848), 1, 0) = ResourceReader.ReadInt32(185852))
         If flag Then
-            TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote1))
+            TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderNote1))
         Else
-            flag = (If(_resourceKey = ResourceReader.ReadInt32(185856), 1, 0) = ResourceReader.ReadInt32(185860)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote2)), "", ResourceReader.ReadInt32(185864) <> 0) = ResourceReader.ReadInt32(185868), 1, 0) = ResourceReader.ReadInt32(185872))
-            If flag Then TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote2))
+            flag = (If(_resourceKey = ResourceReader.ReadInt32(185856), 1, 0) = ResourceReader.ReadInt32(185860)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderNote2)), "", ResourceReader.ReadInt32(185864) <> 0) = ResourceReader.ReadInt32(185868), 1, 0) = ResourceReader.ReadInt32(185872))
+            If flag Then TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderNote2))
         End If
 
         ' With the product logo present and chkShowLogo checked, picLogo loads that file and the
@@ -109,7 +109,7 @@ Partial Public Class arReceiptA401
         flag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim check As Boolean
         If flag Then
-            check = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
+            check = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If check Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(185876) <> 0)
@@ -275,8 +275,8 @@ Partial Public Class arReceiptA401
         ProtectedSelfHolder040.Invoke(txtCompanyEmail, DayHolder.Apply("", RecordStore.Product.Email))
 
         ' From here on the form is read through detailForm. The steps above read
-        ' ReportContext.ActiveDocument.frmInvoiceDetail on every access.
-        detailForm = ReportContext.ActiveDocument.frmInvoiceDetail
+        ' ReportContext.ActiveDocument.InvoiceDetail on every access.
+        detailForm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReceiptNumber)))
         ' The barcode carries the same receipt number text as txtReceiptNumber. Only the barcode's
         ' state follows chkShowReceiptNumber below, and txtReceiptNumber is never toggled.

@@ -120,6 +120,7 @@ Partial Public Class arReceiptA401
     Private _rowCount As Integer
     Private _runningTotal As Double
     Private _currentRow As Integer
+    Private _resourceKey As Integer
     ''' <summary>
     ''' Read once, when the instance is built, so a later change to the template setting does not
     ''' reach a report already created. Convert.ToInt32 turns Nothing into 0. A value that cannot

@@ -5,7 +5,7 @@ Partial Public Class arReceiptA402
     ''' Runs once when the report starts, before any section is laid out, so the page settings
     ''' changed here apply to the whole receipt.
     ''' </summary>
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim ps As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
 
         With ps
@@ -18,7 +18,7 @@ Partial Public Class arReceiptA402
 
         ' A report type other than these three leaves the paper kind as it already stands on
         ' the page settings.
-        Select Case Support.ReportContext.ActiveDocument.CurrentModule.ReportTypeName
+        Select Case Support.ReportContext.ActiveDocument.Settings.ReportTypeName
             Case "A4"
                 ps.PaperKind = CType(Support.ResourceReader.ReadInt32(189368), System.Drawing.Printing.PaperKind)
             Case "A5"
@@ -69,7 +69,7 @@ Partial Public Class arReceiptA402
         lblFileNumber.Text = Support.StringTable2.GetString(232)
         ' Relies on the same active document and current module that chose the paper size
         ' above.
-        txtValue.Text = Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CurrentModule.ValueText))
+        txtValue.Text = Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Settings.ValueText))
     End Sub
 
 End Class

@@ -7,7 +7,7 @@ Partial Public Class arReceiptA402
     ''' Fills one printed detail line from the row at _lineNumber in the invoice item list. Every
     ''' read below uses the current _lineNumber, so it must only be advanced at the end.
     ''' </summary>
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.Format
 
         ' The item number comes from _pageNumber, not from the row index.
         ProtectedSelfHolder040.Invoke(fldItemNo, DayHolder.Invoke(SelfHolder007.Invoke(_pageNumber), StringTable2.GetString(3425)))

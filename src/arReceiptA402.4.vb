@@ -9,7 +9,7 @@ Partial Public Class arReceiptA402
     ''' only the amount and note fields are blanked. Company name, receipt number and both
     ''' addresses are set after the branch, so they are filled either way.
     ''' </summary>
-    Private Sub LoadReceiptFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LoadReceiptFields(ByVal sender As Object, ByVal e As EventArgs) Handles PageFooter1.Format
 
         Dim oBlankForm As frmInvoiceDetail
         Dim oDetailForm As frmInvoiceDetail

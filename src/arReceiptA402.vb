@@ -63,7 +63,7 @@ Partial Public Class arReceiptA402
     ''' This handler runs once per record requested. It sets EOF on every call, both True and False,
     ''' so no earlier fetch decides whether the report keeps reading.
     ''' </summary>
-    Private Sub HandleDetailFetch(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleDetailFetch(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
 
         ' The step added to _pageNumber is read from resources on every fetch, not fixed in the
         ' code. Changing that stored value changes how many fetches happen before the limit is
@@ -82,7 +82,7 @@ Partial Public Class arReceiptA402
     ''' <summary>
     ''' This handler runs at the start of every page, so _reportKey changes once per page.
     ''' </summary>
-    Private Sub HandlePageStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandlePageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' The comparison result is turned into 1 or 0 so it can be checked against a stored
         ' integer. Which branch means "below the bound" therefore depends on that stored value.
         If If(_reportKey < Support.ResourceReader.ReadInt32(189332), 1, 0) = Support.ResourceReader.ReadInt32(189336) Then

@@ -14,7 +14,7 @@ Partial Public Class arReceiptA403
     ''' </summary>
     Private Shared _numericKey As Integer
 
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' Never reset here, so rerunning one instance continues counting.
         _currentRecordIndex = _currentRecordIndex + 1
         ' With _formatCode at 3, fetches one to three return records and the fourth ends data;
@@ -26,7 +26,7 @@ Partial Public Class arReceiptA403
         End If
     End Sub
 
-    Private Sub OnPageStart(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub OnPageStart(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.PageStart
         '~~> Increment
         If If(_numericKey < Support.ConstantTable.ReadInt32(193528), 1, 0) = Support.ConstantTable.ReadInt32(193532) Then
             _numericKey = Support.ConstantTable.ReadInt32(193536)

@@ -9,7 +9,7 @@ Partial Public Class arReceiptA403
     ''' company defaults. Company name, title, notes and receipt reference are set whether or not a
     ''' reference is present.
     ''' </summary>
-    Private Sub ReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         Dim objInvoiceNew, objInvoice As BelriRia.frmInvoiceDetail
         Dim receiptType As Integer
         ' An empty reference means there is nothing to print amounts for, so the first branch only
@@ -18,7 +18,7 @@ Partial Public Class arReceiptA403
         Dim blnFound As Boolean
 
         If rst Then
-            objInvoiceNew = ReportContext.ActiveDocument.Current
+            objInvoiceNew = ReportContext.ActiveDocument.InvoiceDetail
 
             ' Every amount, word and remark field is emptied here. The code after the If still
             ' sets the title, company name, notes and receipt reference.
@@ -37,7 +37,7 @@ Partial Public Class arReceiptA403
 
             objInvoiceNew = InvoiceDetailFormHolder.Form
         Else
-            objInvoice = ReportContext.ActiveDocument.Current
+            objInvoice = ReportContext.ActiveDocument.InvoiceDetail
 
             rst = objInvoice.chkShowAmounts.Checked
             If rst Then
@@ -183,16 +183,16 @@ Partial Public Class arReceiptA403
             If blnFound Then
                 ' The print date needs both the company setting and the form's checkbox. The
                 ' receipt date below needs only the checkbox.
-                rst = ReportContext.ActiveDocument.Current.chkPrintDate.Checked
+                rst = ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate.Checked
                 If rst Then
-                    lblPrintDate.Text = Format(ReportContext.ActiveDocument.Current.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                    lblPrintDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
                     lblPrintDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(193820))
                 End If
             End If
 
-            blnFound = ReportContext.ActiveDocument.Current.chkPrintDate.Checked
+            blnFound = ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate.Checked
             If blnFound Then
-                lblReceiptDate.Text = Format(ReportContext.ActiveDocument.Current.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                lblReceiptDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
                 lblReceiptDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(193824))
             End If
 
@@ -203,14 +203,14 @@ Partial Public Class arReceiptA403
         lblCompanyName.Text = "" & RecordStore.Defaults.CompanyName
 
         ' Title
-        receiptType = ReportContext.ActiveDocument.Current.cboReceiptType.SelectedIndex
-        ' ReportContext.ActiveDocument.Current is read on both branches, so an active invoice form
+        receiptType = ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType.SelectedIndex
+        ' ReportContext.ActiveDocument.InvoiceDetail is read on both branches, so an active invoice form
         ' must exist even when the reference is empty.
         blnFound = receiptType = ResourceReader.ReadInt32(193828)
         If blnFound Then
-            lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.Current.txtReceiptNo.Text & StringTable2.GetString(10647)
+            lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
         Else
-            lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.Current.txtReceiptNo.Text & StringTable2.GetString(10647)
+            lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
         End If
 
         ' Note
@@ -226,7 +226,7 @@ Partial Public Class arReceiptA403
         End If
 
         ' Receipt Reference
-        lblReceiptRef.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.Current.txtReceiptNo.Text & StringTable2.GetString(10647)
+        lblReceiptRef.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
     End Sub
 
 End Class

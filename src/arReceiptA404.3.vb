@@ -8,7 +8,7 @@ Partial Public Class arReceiptA404
     Private WithEvents Shape4 As DataDynamics.ActiveReports.Shape
     Private WithEvents Label20 As DataDynamics.ActiveReports.Label
 
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' Nothing shown resets this counter, so it keeps growing across fetches for the life of
         ' this instance.
         _detailRowIndex = _detailRowIndex + Support.ResourceReader.ReadInt32(197792)
@@ -20,7 +20,7 @@ Partial Public Class arReceiptA404
         End If
     End Sub
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' The comparison is turned into 1 or 0 and matched against a stored value, so the
         ' reset-or-increment choice depends on both the current count and that value.
         If If(_reportSeed < Support.ResourceReader.ReadInt32(197804), 1, 0) = Support.ResourceReader.ReadInt32(197808) Then
@@ -30,7 +30,7 @@ Partial Public Class arReceiptA404
         End If
     End Sub
 
-    Private Sub ApplyPrintSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPrintSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim rptPageSettings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
 
         ' Every margin and page call below writes to the same settings object fetched above.

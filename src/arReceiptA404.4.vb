@@ -9,7 +9,7 @@ Partial Public Class arReceiptA404
     ''' Fills one report line from the grid row at _pageIndex on the invoice detail form. It must
     ''' run once per line, in order, because it advances that row index itself.
     ''' </summary>
-    Private Sub FormatDetail(sender As Object, e As EventArgs)
+    Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
         txtLineNo.Text = _detailRowIndex & Support.StringTable2.GetString(3425)
 
         With My.Forms.frmInvoiceDetail

@@ -10,7 +10,7 @@ Partial Public Class arReceiptA404
     ''' "received from" and footer lines at the end run in both branches, so they are filled even
     ''' when the invoice number is blank.
     ''' </summary>
-    Private Sub FillReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
         Dim FrmI As frmInvoiceDetail
         Dim FI As frmInvoiceDetail
         Dim i As Integer

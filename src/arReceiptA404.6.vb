@@ -8,7 +8,7 @@ Partial Public Class arReceiptA404
     ''' set before this report formats. Order matters where a step reads a control written earlier,
     ''' as the web text append does with txtAddress.
     ''' </summary>
-    Private Sub FormatInvoiceDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatInvoiceDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Dim contactText As String
         Dim webText As String
         Dim parts As String()

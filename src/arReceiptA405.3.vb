@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptA405
 	Inherits DataDynamics.ActiveReports.ActiveReport
 
-	Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeaderSection.Format
 		Dim blankForm, detailForm As frmInvoiceDetail
 		Dim paymentType As Integer
 		' When this test holds, the amount and text boxes are emptied, and no logo, header
@@ -11,7 +11,7 @@ Partial Public Class arReceiptA405
 		Dim x As Boolean = SlotHolder106.Invoke(TextConverter.Invoke(txtCustomer), "", ResourceReader.ReadInt32(201156) <> 0) = ResourceReader.ReadInt32(201160)
 		Dim y As Boolean
 		If x Then
-			blankForm = ReportContext.ActiveDocument.CurrentForm
+			blankForm = ReportContext.ActiveDocument.InvoiceDetail
 			ProtectedSelfHolder040.Invoke(txtAmount, "")
 			ProtectedSelfHolder040.Invoke(txtDiscount, "")
 			ProtectedSelfHolder040.Invoke(txtNetAmount, "")
@@ -26,7 +26,7 @@ Partial Public Class arReceiptA405
 			ProtectedSelfHolder040.Invoke(txtReference, "")
 			blankForm = InvoiceDetailFormHolder.Form
 		Else
-			detailForm = ReportContext.ActiveDocument.CurrentForm
+			detailForm = ReportContext.ActiveDocument.InvoiceDetail
 			x = BoolConverter.Invoke(detailForm.chkShowAmounts)
 			If x Then
 				ProtectedSelfHolder040.Invoke(txtAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtAmount)), StringTable2.GetString(9062)))
@@ -109,9 +109,9 @@ Partial Public Class arReceiptA405
 			y = RecordStore.Defaults.ShowBalance
 			If y Then
 				' The balance needs both the default setting and the form's own check box.
-				x = BoolConverter.Invoke(ReportContext.ActiveDocument.CurrentForm.chkShowBalance)
+				x = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowBalance)
 				If x Then
-					TextSetter.Invoke(lblBalance, SlotHolder026.Invoke(InstanceHolder115.Invoke(ReportContext.ActiveDocument.CurrentForm.txtBalance), StringTable2.GetString(22572)))
+					TextSetter.Invoke(lblBalance, SlotHolder026.Invoke(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtBalance), StringTable2.GetString(22572)))
 					Holder0452.Invoke(lblBalance, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(201212)))
 				End If
 			End If
@@ -120,14 +120,14 @@ Partial Public Class arReceiptA405
 		' The footer, receipt number caption and notes are set on both paths, including the
 		' blanked one.
 		TextSetter.Invoke(lblFooter, DayHolder.Invoke("", RecordStore.Defaults.FooterText))
-		paymentType = ReceiptHolder.Invoke(ReportContext.ActiveDocument.CurrentForm.cboPaymentType)
+		paymentType = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboPaymentType)
 		' Only the caption changes with the payment type; the receipt number printed after it
 		' is the same.
 		y = paymentType = ResourceReader.ReadInt32(201216)
 		If y Then
-			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtReceiptNumber), StringTable2.GetString(10647)))
+			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber), StringTable2.GetString(10647)))
 		Else
-			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtReceiptNumber), StringTable2.GetString(10647)))
+			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber), StringTable2.GetString(10647)))
 		End If
 		ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Defaults.NotesText)))
 	End Sub

@@ -7,7 +7,7 @@ Partial Public Class arReceiptA405
     ''' This fills the receipt header from the open invoice entry form and the product record. Steps
     ''' that read text back from report boxes depend on the order below.
     ''' </summary>
-    Private Sub PrintInvoiceDetail2(sender As Object, e As EventArgs)
+    Private Sub PrintInvoiceDetail2(sender As Object, e As EventArgs) Handles PageFooterSection.Format
         Dim strPhoneFax As String
         Dim strWebEmail As String
         Dim parts As String()
@@ -16,9 +16,9 @@ Partial Public Class arReceiptA405
         ' branch subtracts its own read offset from the combo value, so the same selection can
         ' land on different cases in the two branches. A result outside 0 to 8 matches no case and
         ' leaves the title and subtitle unchanged.
-        Dim blnCondition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkOfficialReceipt), 1, 0) = ResourceReader.ReadInt32(201220))
+        Dim blnCondition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkOfficialReceipt), 1, 0) = ResourceReader.ReadInt32(201220))
         If blnCondition Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(201224)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(201224)
                 Case 0
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
@@ -51,7 +51,7 @@ Partial Public Class arReceiptA405
             ' Cases 0, 1, 2 and 5 use the same title keys as the official branch. Cases 3, 4, 6, 7
             ' and 8 take the title from the form's txtReceiptCaption instead. The subtitle key per
             ' case follows the official branch.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(201228)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(201228)
                 Case 0
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
@@ -62,41 +62,41 @@ Partial Public Class arReceiptA405
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325644))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 3
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 4
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 5
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 6
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 7
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
             End Select
         End If
         ' lblAddressNote is touched only when this condition holds. Otherwise it keeps whatever
         ' state it already had.
-        blnCondition = (SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtAddress), "", ResourceReader.ReadInt32(201232) <> 0) = ResourceReader.ReadInt32(201236))
+        blnCondition = (SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtAddress), "", ResourceReader.ReadInt32(201232) <> 0) = ResourceReader.ReadInt32(201236))
         If blnCondition Then
             Holder009.Invoke(Me.lblAddressNote, ResourceReader.ReadInt32(201240) <> 0)
         End If
         ' The order number is tried first. The quotation number is checked only when the
         ' order-number condition fails, so an order number always wins when both qualify. If
         ' neither qualifies, txtOrderReference is left as it was.
-        blnCondition = (_reportCode = ResourceReader.ReadInt32(201244)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNo)), "", ResourceReader.ReadInt32(201248) <> 0) = ResourceReader.ReadInt32(201252), 1, 0) = ResourceReader.ReadInt32(201256))
+        blnCondition = (_reportCode = ResourceReader.ReadInt32(201244)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNo)), "", ResourceReader.ReadInt32(201248) <> 0) = ResourceReader.ReadInt32(201252), 1, 0) = ResourceReader.ReadInt32(201256))
         If blnCondition Then
-            TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNo))
+            TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNo))
         Else
-            blnCondition = (If(_reportCode = ResourceReader.ReadInt32(201260), 1, 0) = ResourceReader.ReadInt32(201264)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtQuotationNo)), "", ResourceReader.ReadInt32(201268) <> 0) = ResourceReader.ReadInt32(201272), 1, 0) = ResourceReader.ReadInt32(201276))
+            blnCondition = (If(_reportCode = ResourceReader.ReadInt32(201260), 1, 0) = ResourceReader.ReadInt32(201264)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtQuotationNo)), "", ResourceReader.ReadInt32(201268) <> 0) = ResourceReader.ReadInt32(201272), 1, 0) = ResourceReader.ReadInt32(201276))
             If blnCondition Then
-                TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtQuotationNo))
+                TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtQuotationNo))
             End If
         End If
         ' The product's logo file name, joined with DatabaseModule.MessageText, is tested first.
@@ -106,7 +106,7 @@ Partial Public Class arReceiptA405
         blnCondition = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim blnResult As Boolean
         If blnCondition Then
-            blnResult = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkPrintLogo)
+            blnResult = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkPrintLogo)
             If blnResult Then
                 ' The image is loaded from the same joined path that was tested just above. Only
                 ' this path calls AssetHolder2; the two fallbacks call RouteHolder instead.
@@ -289,7 +289,7 @@ Partial Public Class arReceiptA405
         End If
         ' The form reference is cached once so the customer, invoice and date fields below all
         ' read from the same instance.
-        frmMaster = ReportContext.ActiveDocument.frmInvoiceDetail
+        frmMaster = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtCustomerName)))
         ' The delivery name always receives the customer name. Whether it appears is decided later
         ' by chkPrintDeliveryName.

@@ -43,7 +43,7 @@ Partial Public Class arReceiptA405
     ''' Runs once per fetched record and decides, from the running count, whether that record is
     ''' shown.
     ''' </summary>
-    Private Sub OnFetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The counter is advanced before the test, so each record is judged by its count after its
         ' own increment, not before.
         _pageNumber = _pageNumber + Support.ResourceReader.ReadInt32(201028)
@@ -56,7 +56,7 @@ Partial Public Class arReceiptA405
         End If
     End Sub
 
-    Private Sub AdvanceReportCode(sender As Object, e As System.EventArgs)
+    Private Sub AdvanceReportCode(sender As Object, e As System.EventArgs) Handles Me.PageStart
         ' The If(...,1,0) turns the comparison into 0 or 1 so it can be matched against a stored
         ' integer; on a match the code is reset, otherwise it steps up.
         If If(_reportCode < Support.ResourceReader.ReadInt32(201040), 1, 0) = Support.ResourceReader.ReadInt32(201044) Then
@@ -69,7 +69,7 @@ Partial Public Class arReceiptA405
     ''' <summary>
     ''' Page layout is applied first, then the fields are reset, then the header text is filled.
     ''' </summary>
-    Private Sub OnReportStart(sender As Object, e As System.EventArgs)
+    Private Sub OnReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
         Dim c As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201056)))
         ' This value is passed as read, without the InstanceHolder108.Apply step the three

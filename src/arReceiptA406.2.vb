@@ -51,7 +51,7 @@ Partial Public Class arReceiptA406
     ''' Runs on each detail fetch. The counter is advanced before the test, so the comparison sees
     ''' the updated count, including the row now being fetched.
     ''' </summary>
-    Private Sub HandleDetailFetch(ByVal a As Object, ByVal b As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleDetailFetch(ByVal a As Object, ByVal b As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _invoiceId = _invoiceId + Support.ResourceReader.ReadInt32(204468)
         ' The test is strictly greater, so the row that brings the count exactly to _recordCount
         ' still takes the Else branch.
@@ -67,7 +67,7 @@ Partial Public Class arReceiptA406
     ''' Keeps a cycling counter in _cacheLimit. Each call either resets it to a stored start value
     ''' or steps it by a stored amount.
     ''' </summary>
-    Private Sub AlternateRowShading(ByVal a As Object, ByVal b As System.EventArgs)
+    Private Sub AlternateRowShading(ByVal a As Object, ByVal b As System.EventArgs) Handles Me.PageStart
         ' The less-than test is turned into 1 or 0 before it is compared with a stored integer, so
         ' that integer decides which outcome triggers the reset.
         If If(_cacheLimit < Support.ResourceReader.ReadInt32(204480), 1, 0) = Support.ResourceReader.ReadInt32(204484) Then

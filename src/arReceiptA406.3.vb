@@ -8,7 +8,7 @@ Partial Public Class arReceiptA406
     ''' <summary>
     ''' Sets the page layout and empties the text fields before the report runs.
     ''' </summary>
-    Private Sub InitializeReport(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InitializeReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         Me.PageSettings.Margins.Left = 0.5
         Me.PageSettings.Margins.Right = 0.3

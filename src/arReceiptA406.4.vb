@@ -7,7 +7,7 @@ Partial Public Class arReceiptA406
 	''' Runs once per detail row. Every grid read below uses _rowCount, and _rowCount changes only
 	''' at the end, so all columns of one printed line come from the same grid row.
 	''' </summary>
-	Private Sub DetailFormat(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub DetailFormat(ByVal sender As Object, ByVal e As EventArgs) Handles ReportDetail.Format
 		ProtectedSelfHolder040.Invoke(Me.txtSerialNo, DayHolder.Apply(SelfHolder007.Apply(_invoiceId), StringTable2.GetString(3425)))
 		Dim invoiceForm As frmInvoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
 		If BoolConverter.Invoke(invoiceForm.IncludeDetails) Then

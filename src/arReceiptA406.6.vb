@@ -8,7 +8,7 @@ Partial Public Class arReceiptA406
     ''' controls. Only the controls named below are set; any other control keeps its designed
     ''' value.
     ''' </summary>
-    Private Sub FillReceiptSections(sender As Object, e As EventArgs)
+    Private Sub FillReceiptSections(sender As Object, e As EventArgs) Handles ReportPageHeader.Format
         Dim strInvoiceNum1 As String
         Dim strDay1 As String
         Dim frm As frmInvoiceDetail
@@ -16,8 +16,8 @@ Partial Public Class arReceiptA406
         ' template index, shifted by an offset read from resources, onto cases 0 to 8. An
         ' index outside that range matches no case, and all three captions keep their designed
         ' text.
-        If BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkStandardNote) = (ResourceReader.ReadInt32(204676) <> 0) Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboTemplate) - ResourceReader.ReadInt32(204680)
+        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkStandardNote) = (ResourceReader.ReadInt32(204676) <> 0) Then
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboTemplate) - ResourceReader.ReadInt32(204680)
                 Case 0
                     Me.txtVATInv1.Text = StringTable2.GetString(61895)
                     Me.txtVATInv2.Text = StringTable2.GetString(324327)
@@ -59,7 +59,7 @@ Partial Public Class arReceiptA406
         Else
             ' In this table several templates print the user's VAT note as the first caption
             ' instead of a fixed string.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboTemplate) - ResourceReader.ReadInt32(204700)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboTemplate) - ResourceReader.ReadInt32(204700)
                 Case 0
                     Me.txtVATInv1.Text = StringTable2.GetString(61895)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
@@ -67,44 +67,44 @@ Partial Public Class arReceiptA406
                     Me.txtVATInv1.Text = StringTable2.GetString(61924)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 2
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 3
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 4
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 5
                     Me.txtVATInv1.Text = StringTable2.GetString(325741)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 6
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 7
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 8
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
             End Select
         End If
         ' Visibility is set here only when the buyer box is empty. Otherwise the control keeps
         ' its current state.
-        If ReportContext.ActiveDocument.frmInvoiceDetail.txtBuyer.Text = "" Then
+        If ReportContext.ActiveDocument.InvoiceDetail.txtBuyer.Text = "" Then
             Holder009.Invoke(Me.txtVATDemo2, ResourceReader.ReadInt32(204712) <> 0)
         End If
         ' _cacheLimit decides which demo text goes into the first demo field. If neither
         ' condition holds, the field keeps its text.
-        If _cacheLimit = ResourceReader.ReadInt32(204716) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText1.Text) = "") = (ResourceReader.ReadInt32(204728) <> 0)) Then
-            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText1.Text
-        ElseIf ((_cacheLimit = ResourceReader.ReadInt32(204732)) = (ResourceReader.ReadInt32(204736) <> 0)) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText2.Text) = "") = (ResourceReader.ReadInt32(204748) <> 0)) Then
-            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText2.Text
+        If _cacheLimit = ResourceReader.ReadInt32(204716) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDemoText1.Text) = "") = (ResourceReader.ReadInt32(204728) <> 0)) Then
+            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.InvoiceDetail.txtDemoText1.Text
+        ElseIf ((_cacheLimit = ResourceReader.ReadInt32(204732)) = (ResourceReader.ReadInt32(204736) <> 0)) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDemoText2.Text) = "") = (ResourceReader.ReadInt32(204748) <> 0)) Then
+            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.InvoiceDetail.txtDemoText2.Text
         End If
         ' The same path, the data folder text plus the product logo file, is tested here and
         ' loaded on the next matching line. Both places must stay in step.
         If SlotHolder115.Execute(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
                 Me.picLogo.Image = SelfHolder013.Execute(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(204752) <> 0)
                 AssetHolder2.Invoke(Me.picLogo)
@@ -202,7 +202,7 @@ Partial Public Class arReceiptA406
         End If
         Me.txtCompanyTaxCode.Text = "" & RecordStore.Product.TaxCode
         ' Keeps the entry form in a local so the remaining reads stay short.
-        frm = ReportContext.ActiveDocument.frmInvoiceDetail
+        frm = ReportContext.ActiveDocument.InvoiceDetail
         Me.txtInvoiceNo.Text = SelfHolder042.Execute(frm.txtInvoiceNo.Text)
         ' The barcode encodes the same invoice number that is printed as text. Both read the
         ' same form field.

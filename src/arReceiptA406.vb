@@ -126,6 +126,7 @@ Partial Public Class arReceiptA406
     Dim _invoiceId As Integer
     Dim _rowHeight As Double
     Dim _rowCount As Integer
+    Dim _cacheLimit As Integer
     ''' <summary>
     ''' Evaluated once per instance, right after MyBase.New returns and before InitializeComponent
     ''' runs. Later changes to the active document's settings do not reach a report that is already

@@ -11,7 +11,7 @@ Partial Public Class arReceiptA407
     ''' form must be open and filled in first. The receipt shows whatever is on screen at that
     ''' moment.
     ''' </summary>
-    Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         If StrComp(txtNumeroRecibo.Text, "", If(ResourceReader.ReadInt32(208180) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208184) Then
             With frmInvoiceDetail

@@ -67,7 +67,7 @@ Partial Public Class arReceiptA407
     ''' Runs on each detail fetch, counting rows in _currentPage and choosing between two table
     ''' values by whether the count has passed _totalPages.
     ''' </summary>
-    Private Sub OnDetailFetch(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnDetailFetch(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The step comes from the constant table rather than a literal, so the count is not
         ' necessarily one per row.
         Me._currentPage = Me._currentPage + Support.ConstantTable.ReadInt32(208036)
@@ -85,7 +85,7 @@ Partial Public Class arReceiptA407
     ''' Despite its name, this shades nothing; it only resets _pageLimit or advances it by a table
     ''' step.
     ''' </summary>
-    Private Sub AlternateRowShading(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub AlternateRowShading(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.PageStart
         ' The inline If turns the comparison into 1 or 0 so it can be matched against an integer
         ' from the constant table; which outcome resets the counter depends on that table value.
         If If(Me._pageLimit < Support.ConstantTable.ReadInt32(208048), 1, 0) = Support.ConstantTable.ReadInt32(208052) Then

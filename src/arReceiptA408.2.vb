@@ -42,7 +42,7 @@ Partial Public Class arReceiptA408
     Private WithEvents BottomRuleLine As DataDynamics.ActiveReports.Line
 
 #Region "Events"
-    Private Sub OnDetailFetch(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnDetailFetch(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' _pageIndex is never reset here, so a second run of the same instance starts from where
         ' the last one stopped.
         _pageIndex += Support.ResourceReader.ReadInt32(211284)
@@ -56,7 +56,7 @@ Partial Public Class arReceiptA408
         End If
     End Sub
 
-    Private Sub UpdatePageCounter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdatePageCounter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' When the comparison result matches the stored value, the counter is set back to a fixed
         ' start; otherwise it grows by a fixed step, so it cycles rather than growing without
         ' limit.
@@ -64,7 +64,7 @@ Partial Public Class arReceiptA408
         _lookupKey += Support.ResourceReader.ReadInt32(211308)
     End Sub
 
-    Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim pstSetting As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         ' These four calls set the page margins on the same margins object taken from pstSetting;
         ' three values pass through ConvertUnit first.
@@ -76,7 +76,7 @@ Partial Public Class arReceiptA408
         Support.ContextMenu.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211328), PageOrientation))
         ' The company paper setting picks the paper kind; any value other than 0, 1 or 2 leaves
         ' the paper kind as the page settings already had it.
-        Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.CompInfo.Paper)
+        Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Settings.Paper)
             Case 0
                 Support.Holder1142.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211332), System.Drawing.Printing.PaperKind))
             Case 1
@@ -125,7 +125,7 @@ Partial Public Class arReceiptA408
         Support.ProtectedSelfHolder040.Invoke(ItemTotalBox, Support.StringTable2.GetString(232))
         ' The footer takes the company receipt note after two transformations, so changing the
         ' note in settings changes every receipt.
-        Support.TextSetter.Invoke(FooterNoteLabel, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CompInfo.ReceiptNote)))
+        Support.TextSetter.Invoke(FooterNoteLabel, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Settings.ReceiptNote)))
     End Sub
 
 #End Region

@@ -5,7 +5,7 @@ Partial Public Class arReceiptA408
     ''' Called once per detail row. Each call reads grid row _pageCount and advances it at the
     ''' end, so the grid rows and the report rows must stay in the same order.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.Format
         Support.ProtectedSelfHolder040.Invoke(txtLineNo, Support.DayHolder.Call(Support.SelfHolder007.Call(_pageIndex), Support.StringTable2.GetString(3425)))
         With Support.ReportContext.ActiveDocument.InvoiceDetail
             Dim condition As Boolean = Support.BoolConverter.Invoke(.chkShowItemCode)

@@ -3,7 +3,7 @@ Partial Public Class arReceiptA408
 
 #Region "Methods/Sub/Functions"
 
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
 
         Dim rptFrmInvoice, rptFrmPayment As frmInvoiceDetail
         Dim ARDetailFuncID As Integer
@@ -13,7 +13,7 @@ Partial Public Class arReceiptA408
         Dim bResult As Boolean
 
         If bCheck Then
-            rptFrmInvoice = Support.ReportContext.ActiveDocument.CurrentInvoiceForm
+            rptFrmInvoice = Support.ReportContext.ActiveDocument.InvoiceDetail
             Support.ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, "")
             Support.ProtectedSelfHolder040.Invoke(Me.txtDiscount, "")
             Support.ProtectedSelfHolder040.Invoke(Me.txtBalance, "")
@@ -30,7 +30,7 @@ Partial Public Class arReceiptA408
             rptFrmInvoice = Support.InvoiceDetailFormHolder.Form
 
         Else
-            rptFrmPayment = Support.ReportContext.ActiveDocument.CurrentInvoiceForm
+            rptFrmPayment = Support.ReportContext.ActiveDocument.InvoiceDetail
             ' This checkbox decides whether real amounts or the mask text are printed.
             bCheck = Support.BoolConverter.Invoke(rptFrmPayment.chkPrintAmounts)
             If bCheck Then
@@ -111,15 +111,15 @@ Partial Public Class arReceiptA408
         Support.TextSetter.Invoke(Me.lblCompanyName, Support.DayHolder.Execute("", Support.RecordStore.Defaults.CompanyName))
         ' Receipt type is read again from the current form, so this part also runs when the
         ' amounts were blanked.
-        ARDetailFuncID = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.CurrentInvoiceForm.cboReceiptType)
+        ARDetailFuncID = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
         bResult = ARDetailFuncID = Support.ResourceReader.ReadInt32(211472)
         If bResult Then
-            Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CurrentInvoiceForm.txtCustomerName), Support.StringTable2.GetString(10647)))
+            Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName), Support.StringTable2.GetString(10647)))
         Else
-            Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CurrentInvoiceForm.txtCustomerName), Support.StringTable2.GetString(10647)))
+            Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName), Support.StringTable2.GetString(10647)))
         End If
         Support.ProtectedSelfHolder040.Invoke(Me.txtRemarks, Support.DayHolder.Execute("", Support.SelfHolder042.Execute(Support.RecordStore.Defaults.ReceiptRemarks)))
-        Support.TextSetter.Invoke(Me.lblCustomerName, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(326240), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CurrentInvoiceForm.txtCustomerName), Support.StringTable2.GetString(10647)))
+        Support.TextSetter.Invoke(Me.lblCustomerName, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(326240), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName), Support.StringTable2.GetString(10647)))
 
     End Sub
 

@@ -9,18 +9,18 @@ Partial Public Class arReceiptA408
     ''' note fields. The phone string must exist before the address is built, and the address
     ''' before the web text is added to it.
     ''' </summary>
-    Private Sub FormatReceiptDetail(sender As Object, e As EventArgs)
+    Private Sub FormatReceiptDetail(sender As Object, e As EventArgs) Handles PageHeader1.Format
         Dim phoneText As String
         Dim webText As String
         Dim parts As String()
         Dim detailForm As frmInvoiceDetail
         ' The checkbox becomes 1 or 0 and is compared with a stored number, so which title
         ' table applies depends on that number as well as the checkbox.
-        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkSmallFormat), 1, 0) = ResourceReader.ReadInt32(211476))
+        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkSmallFormat), 1, 0) = ResourceReader.ReadInt32(211476))
         If condition Then
             ' The case index is the document type minus a stored offset. An index outside 0 to
             ' 8 matches no case, so both labels keep whatever text they already had.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboDocumentType) - ResourceReader.ReadInt32(211480)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(211480)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(lblSubTitle, StringTable2.GetString(324327))
@@ -52,41 +52,41 @@ Partial Public Class arReceiptA408
             ' This branch uses its own stored offset and never writes lblSubTitle. Cases 0, 1
             ' and 5 use fixed strings; every other case takes the title typed on the invoice
             ' screen.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboDocumentType) - ResourceReader.ReadInt32(211500)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(211500)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61924))
                 Case 2
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
             End Select
         End If
 
         ' There is no else, so when the test fails lblReference keeps its prior state.
-        condition = (SlotHolder106.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtReference), "", ResourceReader.ReadInt32(211504) <> 0) = ResourceReader.ReadInt32(211508))
+        condition = (SlotHolder106.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReference), "", ResourceReader.ReadInt32(211504) <> 0) = ResourceReader.ReadInt32(211508))
         If condition Then Holder009.Invoke(lblReference, ResourceReader.ReadInt32(211512) <> 0)
 
         ' The customer name takes priority; the account name is tried only when this whole
         ' test fails. And evaluates both operands, so every call in this test runs even when
         ' the first comparison is already false.
-        condition = (_lookupKey = ResourceReader.ReadInt32(211516)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerName)), "", ResourceReader.ReadInt32(211520) <> 0) = ResourceReader.ReadInt32(211524), 1, 0) = ResourceReader.ReadInt32(211528))
+        condition = (_lookupKey = ResourceReader.ReadInt32(211516)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName)), "", ResourceReader.ReadInt32(211520) <> 0) = ResourceReader.ReadInt32(211524), 1, 0) = ResourceReader.ReadInt32(211528))
         If condition Then
-            TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerName))
+            TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName))
         Else
-            condition = (If(_lookupKey = ResourceReader.ReadInt32(211532), 1, 0) = ResourceReader.ReadInt32(211536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtAccountName)), "", ResourceReader.ReadInt32(211540) <> 0) = ResourceReader.ReadInt32(211544), 1, 0) = ResourceReader.ReadInt32(211548))
-            If condition Then TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtAccountName))
+            condition = (If(_lookupKey = ResourceReader.ReadInt32(211532), 1, 0) = ResourceReader.ReadInt32(211536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtAccountName)), "", ResourceReader.ReadInt32(211540) <> 0) = ResourceReader.ReadInt32(211544), 1, 0) = ResourceReader.ReadInt32(211548))
+            If condition Then TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtAccountName))
         End If
 
         ' The same DayHolder.Run call is repeated when the image is loaded, so the checked
@@ -94,7 +94,7 @@ Partial Public Class arReceiptA408
         condition = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim condition2 As Boolean
         If condition Then
-            condition2 = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkShowLogo)
+            condition2 = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             ' Only this path loads the product logo. It is also the only path that skips the
             ' four InstanceHolder126 calls made on the company, address, contact and legal
             ' boxes.
@@ -266,7 +266,7 @@ Partial Public Class arReceiptA408
         ProtectedSelfHolder040.Invoke(txtLegalInfo, DayHolder.Run("", RecordStore.Product.LegalNotice))
 
         ' Every client, payment, date and note field below reads from this one form reference.
-        detailForm = ReportContext.ActiveDocument.InvoiceForm
+        detailForm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))
         ' The same client name goes to both the text box and lblClientName.
         ClosingHolder.Invoke(lblClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))

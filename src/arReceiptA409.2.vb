@@ -10,7 +10,7 @@ Partial Public Class arReceiptA409
     ''' The counter grows on every fetch. The comparison is strict, so a count equal to _instanceKey
     ''' still takes the Else branch.
     ''' </summary>
-    Private Sub FetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub FetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
         _currentPage += ResourceReader.ReadInt32(215288)
         If _currentPage > _instanceKey Then
             InstanceHolder015.SetVisible(e, ResourceReader.ReadInt32(215292) <> 0)
@@ -19,7 +19,7 @@ Partial Public Class arReceiptA409
         End If
     End Sub
 
-    Private Sub ToggleParity(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToggleParity(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' The comparison result is turned into 1 or 0 so it can be matched against an integer read
         ' from resources. On a match the counter is reset; otherwise it is advanced.
         If If(_parityState < ResourceReader.ReadInt32(215300), 1, 0) = ResourceReader.ReadInt32(215304) Then
@@ -29,7 +29,7 @@ Partial Public Class arReceiptA409
         End If
     End Sub
 
-    Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim ps As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
         FlightHolder.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215316)))
         CreditNotes.Invoke(GridHolder.Invoke(ps), ResourceReader.ReadSingle(215320))

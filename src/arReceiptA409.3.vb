@@ -6,11 +6,11 @@ Partial Public Class arReceiptA409
     ''' Fills one detail line from grid row _lineIndex. Every cell read below uses that index, so it
     ''' must still point at this row until the last step.
     ''' </summary>
-    Private Sub PrintDetailLine(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PrintDetailLine(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         ' The serial text comes from _currentPage, not from _lineIndex.
         Support.ProtectedSelfHolder040.Apply(txtSerialNo, Support.DayHolder.Invoke(Support.SelfHolder007.Invoke(_currentPage), Support.StringTable2.GetString(3425)))
         Dim blnOption As Boolean
-        With Support.ReportContext.ActiveDocument.InvoiceForm
+        With Support.ReportContext.ActiveDocument.InvoiceDetail
             Dim blnShow As Boolean = Support.BoolConverter.Apply(.ShowItemCode)
             If blnShow Then
                 ' With item codes shown, the description joins two cells with a separator;
@@ -34,12 +34,12 @@ Partial Public Class arReceiptA409
             Support.ProtectedSelfHolder040.Apply(txtQuantity, Support.SlotHolder026.Invoke(Support.SharedHolder124.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215388)))), Support.StringTable2.GetString(9062)))
             Support.ProtectedSelfHolder040.Apply(txtUnit, Support.SelfHolder042.Invoke(Support.SharedHolder062.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215392))))))
         End With
-        blnOption = Support.BoolConverter.Apply(Support.ReportContext.ActiveDocument.InvoiceForm.ShowRates)
+        blnOption = Support.BoolConverter.Apply(Support.ReportContext.ActiveDocument.InvoiceDetail.ShowRates)
         If blnOption Then
-            With Support.ReportContext.ActiveDocument.InvoiceForm
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 Support.ProtectedSelfHolder040.Apply(txtRate, Support.SlotHolder026.Invoke(Support.SharedHolder124.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215396)))), Support.StringTable2.GetString(9062)))
                 ' ShowTax is read only when rates are shown.
-                blnOption = Support.BatchHolder2.Apply(Support.ReportContext.ActiveDocument.InvoiceForm.ShowTax)
+                blnOption = Support.BatchHolder2.Apply(Support.ReportContext.ActiveDocument.InvoiceDetail.ShowTax)
                 If blnOption Then
                     Support.ProtectedSelfHolder040.Apply(txtTax, Support.SlotHolder026.Invoke(Support.SharedHolder124.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215400)))), Support.StringTable2.GetString(9062)))
                 Else
@@ -51,7 +51,7 @@ Partial Public Class arReceiptA409
             ' also changes what gets added. Rows printed with rates hidden add nothing.
             _totalAmount += Support.DoubleConverter.Invoke(Support.TextConverter.Apply(txtAmount))
         Else
-            With Support.ReportContext.ActiveDocument.InvoiceForm
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 ' With rates hidden, all three money fields get the form's EmptyText.
                 Support.ProtectedSelfHolder040.Apply(txtRate, Support.Holder045.Apply(.EmptyText))
                 Support.ProtectedSelfHolder040.Apply(txtTax, Support.Holder045.Apply(.EmptyText))

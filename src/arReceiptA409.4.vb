@@ -6,7 +6,7 @@ Partial Public Class arReceiptA409
     ''' layout or a filled one. The part from the balance onward runs in both cases, so a blank
     ''' receipt still gets the balance, company name, document label and footers.
     ''' </summary>
-    Private Sub PopulateInvoiceDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PopulateInvoiceDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
         Dim oEmptyForm, oForm As frmInvoiceDetail
         Dim nDocumentType As Integer
         ' The blank layout is chosen by comparing the report's own invoice number text with an
@@ -14,7 +14,7 @@ Partial Public Class arReceiptA409
         Dim bFlag As Boolean = Support.SlotHolder106.Apply(Support.TextConverter.Invoke(txtInvoiceNo), "", Support.ConstantTable.ReadInt32(215416) <> 0) = Support.ConstantTable.ReadInt32(215420)
         Dim bCheck As Boolean
         If bFlag Then
-            oEmptyForm = Support.ReportContext.ActiveDocument.InvoiceForm
+            oEmptyForm = Support.ReportContext.ActiveDocument.InvoiceDetail
             ' Blanking every amount field stops values left from an earlier render from showing on
             ' the empty receipt.
             Support.ProtectedSelfHolder040.Invoke(txtTotal, "")
@@ -31,7 +31,7 @@ Partial Public Class arReceiptA409
             Support.ProtectedSelfHolder040.Invoke(txtRemarks, "")
             oEmptyForm = Support.InvoiceDetailFormHolder.Form
         Else
-            oForm = Support.ReportContext.ActiveDocument.InvoiceForm
+            oForm = Support.ReportContext.ActiveDocument.InvoiceDetail
             ' Only an issued invoice prints real amounts. Otherwise the amount fields take the
             ' form's blank placeholder text.
             bFlag = Support.BoolConverter.Invoke(oForm.IsIssued)
@@ -156,21 +156,21 @@ Partial Public Class arReceiptA409
         End If
         ' This reads the active document's form directly, not oForm. It therefore works in the
         ' blank branch, where oForm was never set.
-        bCheck = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceForm.chkShowBalance)
+        bCheck = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkShowBalance)
         If bCheck Then
             ' The balance label is styled only when it is shown. When hidden it keeps the designed
             ' font.
-            Support.TextSetter.Invoke(lblBalance, Support.SlotHolder026.Apply(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceForm.txtBalance), Support.StringTable2.GetString(22572)))
+            Support.TextSetter.Invoke(lblBalance, Support.SlotHolder026.Apply(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtBalance), Support.StringTable2.GetString(22572)))
             Support.Holder0452.Invoke(lblBalance, Support.SharedHolder015.Apply(Support.StringTable2.GetString(295511), Support.ConstantTable.ReadSingle(215564)))
         End If
         Support.TextSetter.Invoke(lblCompanyName, Support.DayHolder.Apply("", Support.RecordStore.Defaults.CompanyName))
-        nDocumentType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceForm.cboDocumentType)
+        nDocumentType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType)
         ' The document type selects which table prefix goes before the document number.
         bCheck = nDocumentType = Support.ConstantTable.ReadInt32(215568)
         If bCheck Then
-            Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceForm.txtDocumentNo), Support.StringTable2.GetString(10647)))
+            Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtDocumentNo), Support.StringTable2.GetString(10647)))
         Else
-            Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceForm.txtDocumentNo), Support.StringTable2.GetString(10647)))
+            Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtDocumentNo), Support.StringTable2.GetString(10647)))
         End If
         Support.ProtectedSelfHolder040.Invoke(txtFooter1, Support.DayHolder.Apply("", Support.SelfHolder042.Apply(Support.RecordStore.Defaults.FooterLine1)))
         ' When the second footer line fails the empty-string comparison, the first footer line is

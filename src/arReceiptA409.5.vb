@@ -8,7 +8,7 @@ Partial Public Class arReceiptA409
     ''' Everything comes from frmInvoiceDetail and RecordStore.Product at the moment this runs.
     ''' Form edits made afterwards do not reach the report until it runs again.
     ''' </summary>
-    Private Sub FillReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
 
         ' The checkbox is turned into 1 or 0 and compared with a stored integer, so only a
         ' stored 0 or 1 can ever match. Each branch subtracts its own stored offset from

@@ -154,4 +154,608 @@ Partial Public Class arReceiptA409
     Private _instanceKey As Integer
 
     Private Shared _parityState As Integer
+
+    Friend WithEvents BarcodeDocumentNo As DataDynamics.ActiveReports.Barcode
+    Friend WithEvents CustomerCode As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents LabelChequeDate As DataDynamics.ActiveReports.Label
+    Friend WithEvents LabelDueDate As DataDynamics.ActiveReports.Label
+    Friend WithEvents LabelNoteTitle As DataDynamics.ActiveReports.Label
+    Friend WithEvents LabelReceiptFrom As DataDynamics.ActiveReports.Label
+    Friend WithEvents PictureLogo As DataDynamics.ActiveReports.Picture
+    Friend WithEvents TextAddress As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextAmountText As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBank As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox01 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox02 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox03 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox04 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox05 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox06 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox07 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox08 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox09 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox11 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox12 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox13 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox14 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox15 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox16 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox17 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox18 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox19 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox21 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox26 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox30 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox33 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBoxCaption As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBoxValue As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextChequeDate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextCompanyInfo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextCompanyName As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextContact As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextCustomerAddress As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextCustomerName As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextDescription As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextDocumentNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextDueDate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextNote As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextTaxId As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblBalance As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblCompanyName As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblCustomer As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDocument As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblHeaderNote As DataDynamics.ActiveReports.Label
+    Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
+    Friend WithEvents picStamp As DataDynamics.ActiveReports.Picture
+    Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDescription As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtFooter1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtFooter2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtInvoiceNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtNet As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRemarks As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSerialNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTax As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTax1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTax2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTotal As DataDynamics.ActiveReports.TextBox
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PageHeader1 = New DataDynamics.ActiveReports.PageHeader()
+        Me.Detail1 = New DataDynamics.ActiveReports.Detail()
+        Me.PageFooter1 = New DataDynamics.ActiveReports.PageFooter()
+        Me.TextBox10 = New DataDynamics.ActiveReports.TextBox()
+        Me.BarcodeDocumentNo = New DataDynamics.ActiveReports.Barcode()
+        Me.CustomerCode = New DataDynamics.ActiveReports.TextBox()
+        Me.LabelChequeDate = New DataDynamics.ActiveReports.Label()
+        Me.LabelDueDate = New DataDynamics.ActiveReports.Label()
+        Me.LabelNoteTitle = New DataDynamics.ActiveReports.Label()
+        Me.LabelReceiptFrom = New DataDynamics.ActiveReports.Label()
+        Me.PictureLogo = New DataDynamics.ActiveReports.Picture()
+        Me.TextAddress = New DataDynamics.ActiveReports.TextBox()
+        Me.TextAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.TextAmountText = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBank = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox01 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox02 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox03 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox04 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox05 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox06 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox07 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox08 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox09 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox11 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox12 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox13 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox14 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox15 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox16 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox17 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox18 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox19 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox20 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox21 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox22 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox23 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox24 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox25 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox26 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox27 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox28 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox29 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox30 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox31 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox32 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBox33 = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBoxCaption = New DataDynamics.ActiveReports.TextBox()
+        Me.TextBoxValue = New DataDynamics.ActiveReports.TextBox()
+        Me.TextChequeDate = New DataDynamics.ActiveReports.TextBox()
+        Me.TextCompanyInfo = New DataDynamics.ActiveReports.TextBox()
+        Me.TextCompanyName = New DataDynamics.ActiveReports.TextBox()
+        Me.TextContact = New DataDynamics.ActiveReports.TextBox()
+        Me.TextCustomerAddress = New DataDynamics.ActiveReports.TextBox()
+        Me.TextCustomerName = New DataDynamics.ActiveReports.TextBox()
+        Me.TextDescription = New DataDynamics.ActiveReports.TextBox()
+        Me.TextDocumentNo = New DataDynamics.ActiveReports.TextBox()
+        Me.TextDueDate = New DataDynamics.ActiveReports.TextBox()
+        Me.TextNote = New DataDynamics.ActiveReports.TextBox()
+        Me.TextTaxId = New DataDynamics.ActiveReports.TextBox()
+        Me.txtUnit = New DataDynamics.ActiveReports.TextBox()
+        Me.txtAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDescription = New DataDynamics.ActiveReports.TextBox()
+        Me.txtQuantity = New DataDynamics.ActiveReports.TextBox()
+        Me.txtRate = New DataDynamics.ActiveReports.TextBox()
+        Me.txtSerialNo = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTax = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtBank = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDate = New DataDynamics.ActiveReports.TextBox()
+        Me.lblBalance = New DataDynamics.ActiveReports.Label()
+        Me.lblCompanyName = New DataDynamics.ActiveReports.Label()
+        Me.lblCustomer = New DataDynamics.ActiveReports.Label()
+        Me.lblDocument = New DataDynamics.ActiveReports.Label()
+        Me.lblHeaderNote = New DataDynamics.ActiveReports.Label()
+        Me.picLogo = New DataDynamics.ActiveReports.Picture()
+        Me.picStamp = New DataDynamics.ActiveReports.Picture()
+        Me.txtAmountInWords = New DataDynamics.ActiveReports.TextBox()
+        Me.txtFooter1 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtFooter2 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtInvoiceNo = New DataDynamics.ActiveReports.TextBox()
+        Me.txtNet = New DataDynamics.ActiveReports.TextBox()
+        Me.txtRemarks = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTax1 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTax2 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTotal = New DataDynamics.ActiveReports.TextBox()
+        '
+        'PageHeader1
+        '
+        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TextBox10, Me.BarcodeDocumentNo, Me.CustomerCode, Me.LabelChequeDate, Me.LabelDueDate, Me.LabelNoteTitle, Me.LabelReceiptFrom, Me.PictureLogo, Me.TextAddress, Me.TextAmount, Me.TextAmountText, Me.TextBank, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.TextBox04, Me.TextBox05, Me.TextBox06, Me.TextBox07, Me.TextBox08, Me.TextBox09, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28, Me.TextBox29, Me.TextBox30, Me.TextBox31, Me.TextBox32, Me.TextBox33, Me.TextBoxCaption, Me.TextBoxValue, Me.TextChequeDate, Me.TextCompanyInfo, Me.TextCompanyName, Me.TextContact, Me.TextCustomerAddress, Me.TextCustomerName, Me.TextDescription, Me.TextDocumentNo, Me.TextDueDate, Me.TextNote, Me.TextTaxId})
+        Me.PageHeader1.Height = 4.23!
+        Me.PageHeader1.Name = "PageHeader1"
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.Left = 0.00!
+        Me.TextBox10.Top = 0.00!
+        Me.TextBox10.Width = 2.40!
+        Me.TextBox10.Height = 0.2!
+        Me.BarcodeDocumentNo.Name = "BarcodeDocumentNo"
+        Me.BarcodeDocumentNo.Left = 2.50!
+        Me.BarcodeDocumentNo.Top = 0.00!
+        Me.BarcodeDocumentNo.Width = 2.40!
+        Me.BarcodeDocumentNo.Height = 0.2!
+        Me.CustomerCode.Name = "CustomerCode"
+        Me.CustomerCode.Left = 5.00!
+        Me.CustomerCode.Top = 0.00!
+        Me.CustomerCode.Width = 2.40!
+        Me.CustomerCode.Height = 0.2!
+        Me.LabelChequeDate.Name = "LabelChequeDate"
+        Me.LabelChequeDate.Left = 0.00!
+        Me.LabelChequeDate.Top = 0.22!
+        Me.LabelChequeDate.Width = 2.40!
+        Me.LabelChequeDate.Height = 0.2!
+        Me.LabelDueDate.Name = "LabelDueDate"
+        Me.LabelDueDate.Left = 2.50!
+        Me.LabelDueDate.Top = 0.22!
+        Me.LabelDueDate.Width = 2.40!
+        Me.LabelDueDate.Height = 0.2!
+        Me.LabelNoteTitle.Name = "LabelNoteTitle"
+        Me.LabelNoteTitle.Left = 5.00!
+        Me.LabelNoteTitle.Top = 0.22!
+        Me.LabelNoteTitle.Width = 2.40!
+        Me.LabelNoteTitle.Height = 0.2!
+        Me.LabelReceiptFrom.Name = "LabelReceiptFrom"
+        Me.LabelReceiptFrom.Left = 0.00!
+        Me.LabelReceiptFrom.Top = 0.44!
+        Me.LabelReceiptFrom.Width = 2.40!
+        Me.LabelReceiptFrom.Height = 0.2!
+        Me.PictureLogo.Name = "PictureLogo"
+        Me.PictureLogo.Left = 2.50!
+        Me.PictureLogo.Top = 0.44!
+        Me.PictureLogo.Width = 2.40!
+        Me.PictureLogo.Height = 0.2!
+        Me.TextAddress.Name = "TextAddress"
+        Me.TextAddress.Left = 5.00!
+        Me.TextAddress.Top = 0.44!
+        Me.TextAddress.Width = 2.40!
+        Me.TextAddress.Height = 0.2!
+        Me.TextAmount.Name = "TextAmount"
+        Me.TextAmount.Left = 0.00!
+        Me.TextAmount.Top = 0.66!
+        Me.TextAmount.Width = 2.40!
+        Me.TextAmount.Height = 0.2!
+        Me.TextAmountText.Name = "TextAmountText"
+        Me.TextAmountText.Left = 2.50!
+        Me.TextAmountText.Top = 0.66!
+        Me.TextAmountText.Width = 2.40!
+        Me.TextAmountText.Height = 0.2!
+        Me.TextBank.Name = "TextBank"
+        Me.TextBank.Left = 5.00!
+        Me.TextBank.Top = 0.66!
+        Me.TextBank.Width = 2.40!
+        Me.TextBank.Height = 0.2!
+        Me.TextBox01.Name = "TextBox01"
+        Me.TextBox01.Left = 0.00!
+        Me.TextBox01.Top = 0.88!
+        Me.TextBox01.Width = 2.40!
+        Me.TextBox01.Height = 0.2!
+        Me.TextBox02.Name = "TextBox02"
+        Me.TextBox02.Left = 2.50!
+        Me.TextBox02.Top = 0.88!
+        Me.TextBox02.Width = 2.40!
+        Me.TextBox02.Height = 0.2!
+        Me.TextBox03.Name = "TextBox03"
+        Me.TextBox03.Left = 5.00!
+        Me.TextBox03.Top = 0.88!
+        Me.TextBox03.Width = 2.40!
+        Me.TextBox03.Height = 0.2!
+        Me.TextBox04.Name = "TextBox04"
+        Me.TextBox04.Left = 0.00!
+        Me.TextBox04.Top = 1.10!
+        Me.TextBox04.Width = 2.40!
+        Me.TextBox04.Height = 0.2!
+        Me.TextBox05.Name = "TextBox05"
+        Me.TextBox05.Left = 2.50!
+        Me.TextBox05.Top = 1.10!
+        Me.TextBox05.Width = 2.40!
+        Me.TextBox05.Height = 0.2!
+        Me.TextBox06.Name = "TextBox06"
+        Me.TextBox06.Left = 5.00!
+        Me.TextBox06.Top = 1.10!
+        Me.TextBox06.Width = 2.40!
+        Me.TextBox06.Height = 0.2!
+        Me.TextBox07.Name = "TextBox07"
+        Me.TextBox07.Left = 0.00!
+        Me.TextBox07.Top = 1.32!
+        Me.TextBox07.Width = 2.40!
+        Me.TextBox07.Height = 0.2!
+        Me.TextBox08.Name = "TextBox08"
+        Me.TextBox08.Left = 2.50!
+        Me.TextBox08.Top = 1.32!
+        Me.TextBox08.Width = 2.40!
+        Me.TextBox08.Height = 0.2!
+        Me.TextBox09.Name = "TextBox09"
+        Me.TextBox09.Left = 5.00!
+        Me.TextBox09.Top = 1.32!
+        Me.TextBox09.Width = 2.40!
+        Me.TextBox09.Height = 0.2!
+        Me.TextBox11.Name = "TextBox11"
+        Me.TextBox11.Left = 0.00!
+        Me.TextBox11.Top = 1.54!
+        Me.TextBox11.Width = 2.40!
+        Me.TextBox11.Height = 0.2!
+        Me.TextBox12.Name = "TextBox12"
+        Me.TextBox12.Left = 2.50!
+        Me.TextBox12.Top = 1.54!
+        Me.TextBox12.Width = 2.40!
+        Me.TextBox12.Height = 0.2!
+        Me.TextBox13.Name = "TextBox13"
+        Me.TextBox13.Left = 5.00!
+        Me.TextBox13.Top = 1.54!
+        Me.TextBox13.Width = 2.40!
+        Me.TextBox13.Height = 0.2!
+        Me.TextBox14.Name = "TextBox14"
+        Me.TextBox14.Left = 0.00!
+        Me.TextBox14.Top = 1.76!
+        Me.TextBox14.Width = 2.40!
+        Me.TextBox14.Height = 0.2!
+        Me.TextBox15.Name = "TextBox15"
+        Me.TextBox15.Left = 2.50!
+        Me.TextBox15.Top = 1.76!
+        Me.TextBox15.Width = 2.40!
+        Me.TextBox15.Height = 0.2!
+        Me.TextBox16.Name = "TextBox16"
+        Me.TextBox16.Left = 5.00!
+        Me.TextBox16.Top = 1.76!
+        Me.TextBox16.Width = 2.40!
+        Me.TextBox16.Height = 0.2!
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.Left = 0.00!
+        Me.TextBox17.Top = 1.98!
+        Me.TextBox17.Width = 2.40!
+        Me.TextBox17.Height = 0.2!
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.Left = 2.50!
+        Me.TextBox18.Top = 1.98!
+        Me.TextBox18.Width = 2.40!
+        Me.TextBox18.Height = 0.2!
+        Me.TextBox19.Name = "TextBox19"
+        Me.TextBox19.Left = 5.00!
+        Me.TextBox19.Top = 1.98!
+        Me.TextBox19.Width = 2.40!
+        Me.TextBox19.Height = 0.2!
+        Me.TextBox20.Name = "TextBox20"
+        Me.TextBox20.Left = 0.00!
+        Me.TextBox20.Top = 2.20!
+        Me.TextBox20.Width = 2.40!
+        Me.TextBox20.Height = 0.2!
+        Me.TextBox21.Name = "TextBox21"
+        Me.TextBox21.Left = 2.50!
+        Me.TextBox21.Top = 2.20!
+        Me.TextBox21.Width = 2.40!
+        Me.TextBox21.Height = 0.2!
+        Me.TextBox22.Name = "TextBox22"
+        Me.TextBox22.Left = 5.00!
+        Me.TextBox22.Top = 2.20!
+        Me.TextBox22.Width = 2.40!
+        Me.TextBox22.Height = 0.2!
+        Me.TextBox23.Name = "TextBox23"
+        Me.TextBox23.Left = 0.00!
+        Me.TextBox23.Top = 2.42!
+        Me.TextBox23.Width = 2.40!
+        Me.TextBox23.Height = 0.2!
+        Me.TextBox24.Name = "TextBox24"
+        Me.TextBox24.Left = 2.50!
+        Me.TextBox24.Top = 2.42!
+        Me.TextBox24.Width = 2.40!
+        Me.TextBox24.Height = 0.2!
+        Me.TextBox25.Name = "TextBox25"
+        Me.TextBox25.Left = 5.00!
+        Me.TextBox25.Top = 2.42!
+        Me.TextBox25.Width = 2.40!
+        Me.TextBox25.Height = 0.2!
+        Me.TextBox26.Name = "TextBox26"
+        Me.TextBox26.Left = 0.00!
+        Me.TextBox26.Top = 2.64!
+        Me.TextBox26.Width = 2.40!
+        Me.TextBox26.Height = 0.2!
+        Me.TextBox27.Name = "TextBox27"
+        Me.TextBox27.Left = 2.50!
+        Me.TextBox27.Top = 2.64!
+        Me.TextBox27.Width = 2.40!
+        Me.TextBox27.Height = 0.2!
+        Me.TextBox28.Name = "TextBox28"
+        Me.TextBox28.Left = 5.00!
+        Me.TextBox28.Top = 2.64!
+        Me.TextBox28.Width = 2.40!
+        Me.TextBox28.Height = 0.2!
+        Me.TextBox29.Name = "TextBox29"
+        Me.TextBox29.Left = 0.00!
+        Me.TextBox29.Top = 2.86!
+        Me.TextBox29.Width = 2.40!
+        Me.TextBox29.Height = 0.2!
+        Me.TextBox30.Name = "TextBox30"
+        Me.TextBox30.Left = 2.50!
+        Me.TextBox30.Top = 2.86!
+        Me.TextBox30.Width = 2.40!
+        Me.TextBox30.Height = 0.2!
+        Me.TextBox31.Name = "TextBox31"
+        Me.TextBox31.Left = 5.00!
+        Me.TextBox31.Top = 2.86!
+        Me.TextBox31.Width = 2.40!
+        Me.TextBox31.Height = 0.2!
+        Me.TextBox32.Name = "TextBox32"
+        Me.TextBox32.Left = 0.00!
+        Me.TextBox32.Top = 3.08!
+        Me.TextBox32.Width = 2.40!
+        Me.TextBox32.Height = 0.2!
+        Me.TextBox33.Name = "TextBox33"
+        Me.TextBox33.Left = 2.50!
+        Me.TextBox33.Top = 3.08!
+        Me.TextBox33.Width = 2.40!
+        Me.TextBox33.Height = 0.2!
+        Me.TextBoxCaption.Name = "TextBoxCaption"
+        Me.TextBoxCaption.Left = 5.00!
+        Me.TextBoxCaption.Top = 3.08!
+        Me.TextBoxCaption.Width = 2.40!
+        Me.TextBoxCaption.Height = 0.2!
+        Me.TextBoxValue.Name = "TextBoxValue"
+        Me.TextBoxValue.Left = 0.00!
+        Me.TextBoxValue.Top = 3.30!
+        Me.TextBoxValue.Width = 2.40!
+        Me.TextBoxValue.Height = 0.2!
+        Me.TextChequeDate.Name = "TextChequeDate"
+        Me.TextChequeDate.Left = 2.50!
+        Me.TextChequeDate.Top = 3.30!
+        Me.TextChequeDate.Width = 2.40!
+        Me.TextChequeDate.Height = 0.2!
+        Me.TextCompanyInfo.Name = "TextCompanyInfo"
+        Me.TextCompanyInfo.Left = 5.00!
+        Me.TextCompanyInfo.Top = 3.30!
+        Me.TextCompanyInfo.Width = 2.40!
+        Me.TextCompanyInfo.Height = 0.2!
+        Me.TextCompanyName.Name = "TextCompanyName"
+        Me.TextCompanyName.Left = 0.00!
+        Me.TextCompanyName.Top = 3.52!
+        Me.TextCompanyName.Width = 2.40!
+        Me.TextCompanyName.Height = 0.2!
+        Me.TextContact.Name = "TextContact"
+        Me.TextContact.Left = 2.50!
+        Me.TextContact.Top = 3.52!
+        Me.TextContact.Width = 2.40!
+        Me.TextContact.Height = 0.2!
+        Me.TextCustomerAddress.Name = "TextCustomerAddress"
+        Me.TextCustomerAddress.Left = 5.00!
+        Me.TextCustomerAddress.Top = 3.52!
+        Me.TextCustomerAddress.Width = 2.40!
+        Me.TextCustomerAddress.Height = 0.2!
+        Me.TextCustomerName.Name = "TextCustomerName"
+        Me.TextCustomerName.Left = 0.00!
+        Me.TextCustomerName.Top = 3.74!
+        Me.TextCustomerName.Width = 2.40!
+        Me.TextCustomerName.Height = 0.2!
+        Me.TextDescription.Name = "TextDescription"
+        Me.TextDescription.Left = 2.50!
+        Me.TextDescription.Top = 3.74!
+        Me.TextDescription.Width = 2.40!
+        Me.TextDescription.Height = 0.2!
+        Me.TextDocumentNo.Name = "TextDocumentNo"
+        Me.TextDocumentNo.Left = 5.00!
+        Me.TextDocumentNo.Top = 3.74!
+        Me.TextDocumentNo.Width = 2.40!
+        Me.TextDocumentNo.Height = 0.2!
+        Me.TextDueDate.Name = "TextDueDate"
+        Me.TextDueDate.Left = 0.00!
+        Me.TextDueDate.Top = 3.96!
+        Me.TextDueDate.Width = 2.40!
+        Me.TextDueDate.Height = 0.2!
+        Me.TextNote.Name = "TextNote"
+        Me.TextNote.Left = 2.50!
+        Me.TextNote.Top = 3.96!
+        Me.TextNote.Width = 2.40!
+        Me.TextNote.Height = 0.2!
+        Me.TextTaxId.Name = "TextTaxId"
+        Me.TextTaxId.Left = 5.00!
+        Me.TextTaxId.Top = 3.96!
+        Me.TextTaxId.Width = 2.40!
+        Me.TextTaxId.Height = 0.2!
+        '
+        'Detail1
+        '
+        Me.Detail1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtUnit, Me.txtAmount, Me.txtDescription, Me.txtQuantity, Me.txtRate, Me.txtSerialNo, Me.txtTax})
+        Me.Detail1.Height = 0.71!
+        Me.Detail1.Name = "Detail1"
+        Me.txtUnit.Name = "txtUnit"
+        Me.txtUnit.Left = 0.00!
+        Me.txtUnit.Top = 0.00!
+        Me.txtUnit.Width = 2.40!
+        Me.txtUnit.Height = 0.2!
+        Me.txtAmount.Name = "txtAmount"
+        Me.txtAmount.Left = 2.50!
+        Me.txtAmount.Top = 0.00!
+        Me.txtAmount.Width = 2.40!
+        Me.txtAmount.Height = 0.2!
+        Me.txtDescription.Name = "txtDescription"
+        Me.txtDescription.Left = 5.00!
+        Me.txtDescription.Top = 0.00!
+        Me.txtDescription.Width = 2.40!
+        Me.txtDescription.Height = 0.2!
+        Me.txtQuantity.Name = "txtQuantity"
+        Me.txtQuantity.Left = 0.00!
+        Me.txtQuantity.Top = 0.22!
+        Me.txtQuantity.Width = 2.40!
+        Me.txtQuantity.Height = 0.2!
+        Me.txtRate.Name = "txtRate"
+        Me.txtRate.Left = 2.50!
+        Me.txtRate.Top = 0.22!
+        Me.txtRate.Width = 2.40!
+        Me.txtRate.Height = 0.2!
+        Me.txtSerialNo.Name = "txtSerialNo"
+        Me.txtSerialNo.Left = 5.00!
+        Me.txtSerialNo.Top = 0.22!
+        Me.txtSerialNo.Width = 2.40!
+        Me.txtSerialNo.Height = 0.2!
+        Me.txtTax.Name = "txtTax"
+        Me.txtTax.Left = 0.00!
+        Me.txtTax.Top = 0.44!
+        Me.txtTax.Width = 2.40!
+        Me.txtTax.Height = 0.2!
+        '
+        'PageFooter1
+        '
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtBank, Me.txtDate, Me.lblBalance, Me.lblCompanyName, Me.lblCustomer, Me.lblDocument, Me.lblHeaderNote, Me.picLogo, Me.picStamp, Me.txtAmountInWords, Me.txtFooter1, Me.txtFooter2, Me.txtInvoiceNo, Me.txtNet, Me.txtRemarks, Me.txtTax1, Me.txtTax2, Me.txtTotal})
+        Me.PageFooter1.Height = 1.59!
+        Me.PageFooter1.Name = "PageFooter1"
+        Me.txtDiscount.Name = "txtDiscount"
+        Me.txtDiscount.Left = 0.00!
+        Me.txtDiscount.Top = 0.00!
+        Me.txtDiscount.Width = 2.40!
+        Me.txtDiscount.Height = 0.2!
+        Me.txtBank.Name = "txtBank"
+        Me.txtBank.Left = 2.50!
+        Me.txtBank.Top = 0.00!
+        Me.txtBank.Width = 2.40!
+        Me.txtBank.Height = 0.2!
+        Me.txtDate.Name = "txtDate"
+        Me.txtDate.Left = 5.00!
+        Me.txtDate.Top = 0.00!
+        Me.txtDate.Width = 2.40!
+        Me.txtDate.Height = 0.2!
+        Me.lblBalance.Name = "lblBalance"
+        Me.lblBalance.Left = 0.00!
+        Me.lblBalance.Top = 0.22!
+        Me.lblBalance.Width = 2.40!
+        Me.lblBalance.Height = 0.2!
+        Me.lblCompanyName.Name = "lblCompanyName"
+        Me.lblCompanyName.Left = 2.50!
+        Me.lblCompanyName.Top = 0.22!
+        Me.lblCompanyName.Width = 2.40!
+        Me.lblCompanyName.Height = 0.2!
+        Me.lblCustomer.Name = "lblCustomer"
+        Me.lblCustomer.Left = 5.00!
+        Me.lblCustomer.Top = 0.22!
+        Me.lblCustomer.Width = 2.40!
+        Me.lblCustomer.Height = 0.2!
+        Me.lblDocument.Name = "lblDocument"
+        Me.lblDocument.Left = 0.00!
+        Me.lblDocument.Top = 0.44!
+        Me.lblDocument.Width = 2.40!
+        Me.lblDocument.Height = 0.2!
+        Me.lblHeaderNote.Name = "lblHeaderNote"
+        Me.lblHeaderNote.Left = 2.50!
+        Me.lblHeaderNote.Top = 0.44!
+        Me.lblHeaderNote.Width = 2.40!
+        Me.lblHeaderNote.Height = 0.2!
+        Me.picLogo.Name = "picLogo"
+        Me.picLogo.Left = 5.00!
+        Me.picLogo.Top = 0.44!
+        Me.picLogo.Width = 2.40!
+        Me.picLogo.Height = 0.2!
+        Me.picStamp.Name = "picStamp"
+        Me.picStamp.Left = 0.00!
+        Me.picStamp.Top = 0.66!
+        Me.picStamp.Width = 2.40!
+        Me.picStamp.Height = 0.2!
+        Me.txtAmountInWords.Name = "txtAmountInWords"
+        Me.txtAmountInWords.Left = 2.50!
+        Me.txtAmountInWords.Top = 0.66!
+        Me.txtAmountInWords.Width = 2.40!
+        Me.txtAmountInWords.Height = 0.2!
+        Me.txtFooter1.Name = "txtFooter1"
+        Me.txtFooter1.Left = 5.00!
+        Me.txtFooter1.Top = 0.66!
+        Me.txtFooter1.Width = 2.40!
+        Me.txtFooter1.Height = 0.2!
+        Me.txtFooter2.Name = "txtFooter2"
+        Me.txtFooter2.Left = 0.00!
+        Me.txtFooter2.Top = 0.88!
+        Me.txtFooter2.Width = 2.40!
+        Me.txtFooter2.Height = 0.2!
+        Me.txtInvoiceNo.Name = "txtInvoiceNo"
+        Me.txtInvoiceNo.Left = 2.50!
+        Me.txtInvoiceNo.Top = 0.88!
+        Me.txtInvoiceNo.Width = 2.40!
+        Me.txtInvoiceNo.Height = 0.2!
+        Me.txtNet.Name = "txtNet"
+        Me.txtNet.Left = 5.00!
+        Me.txtNet.Top = 0.88!
+        Me.txtNet.Width = 2.40!
+        Me.txtNet.Height = 0.2!
+        Me.txtRemarks.Name = "txtRemarks"
+        Me.txtRemarks.Left = 0.00!
+        Me.txtRemarks.Top = 1.10!
+        Me.txtRemarks.Width = 2.40!
+        Me.txtRemarks.Height = 0.2!
+        Me.txtTax1.Name = "txtTax1"
+        Me.txtTax1.Left = 2.50!
+        Me.txtTax1.Top = 1.10!
+        Me.txtTax1.Width = 2.40!
+        Me.txtTax1.Height = 0.2!
+        Me.txtTax2.Name = "txtTax2"
+        Me.txtTax2.Left = 5.00!
+        Me.txtTax2.Top = 1.10!
+        Me.txtTax2.Width = 2.40!
+        Me.txtTax2.Height = 0.2!
+        Me.txtTotal.Name = "txtTotal"
+        Me.txtTotal.Left = 0.00!
+        Me.txtTotal.Top = 1.32!
+        Me.txtTotal.Width = 2.40!
+        Me.txtTotal.Height = 0.2!
+        Me.Sections.Add(Me.PageHeader1)
+        Me.Sections.Add(Me.Detail1)
+        Me.Sections.Add(Me.PageFooter1)
+    End Sub
 End Class

@@ -17,7 +17,7 @@ Partial Public Class arReceiptA410
     ''' Runs once for each detail fetch. _currentRow only grows here, so once it passes _layoutId
     ''' the second branch is no longer taken for the rest of this instance.
     ''' </summary>
-    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _currentRow = _currentRow + Support.ResourceReader.ReadInt32(219536)
         If _currentRow > _layoutId Then
             Support.InstanceHolder015.SetVisible(eArgs, Support.ResourceReader.ReadInt32(219540) <> 0)
@@ -26,7 +26,7 @@ Partial Public Class arReceiptA410
         End If
 
     End Sub
-    Private Sub AdvanceRecordIndex(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AdvanceRecordIndex(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PageStart
         ' The comparison becomes 1 or 0 before it is checked against the stored value. If that
         ' value is anything other than 0 or 1, the reset branch can never run and the index only
         ' grows.
@@ -37,7 +37,7 @@ Partial Public Class arReceiptA410
         End If
     End Sub
 
-    Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         Dim x As DataDynamics.ActiveReports.PageSettings
         x = Support.VervainHolder.Invoke(Me)
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219564)))

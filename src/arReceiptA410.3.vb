@@ -5,7 +5,7 @@ Partial Public Class arReceiptA410
     ''' Runs once per detail section and reads the open frmInvoiceDetail, so that form must be
     ''' loaded with its item grid filled.
     ''' </summary>
-    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
 
         txtNo.Text = _currentRow & Global.Support.StringTable2.GetString(3425)
 

@@ -6,7 +6,7 @@ Partial Public Class arReceiptA410
     ''' Runs as an event handler. It either blanks the amount fields or copies them from the open
     ''' invoice's detail, then always fills the trailing terms, tariff and decimals fields.
     ''' </summary>
-    Private Sub PopulateInvoiceFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PopulateInvoiceFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
         ' The first branch only blanks fields and the second copies them from
         ' Support.ReportContext.ActiveDocument.InvoiceDetail. txtRate, the line-item fields and
         ' the service-code fields are not touched in the blanking branch.

@@ -10,7 +10,7 @@ Partial Public Class arReceiptA410
     ''' the currency caption, bank code, logo and header positions, company and client text, and
     ''' optional field visibility.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Dim phoneLine As String
         Dim webLine As String
         Dim parts As String()
@@ -18,13 +18,13 @@ Partial Public Class arReceiptA410
 
         ' chkArabic is turned into 0 or 1 and compared with a stored value. The result picks which
         ' caption table below is used.
-        Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.chkArabic), 1, 0) = ResourceReader.ReadInt32(219832))
+        Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkArabic), 1, 0) = ResourceReader.ReadInt32(219832))
 
         If condition Then
 
             ' There is no Case Else. A rate index outside 0 to 8 after the offset leaves
             ' TextBox243 with whatever text it already held.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.cboRateID) - ResourceReader.ReadInt32(219836)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboRateID) - ResourceReader.ReadInt32(219836)
                 Case 0
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325544))
                 Case 1
@@ -49,7 +49,7 @@ Partial Public Class arReceiptA410
             ' This uses the same index range as the first table. Cases 3, 4, 6, 7 and 8 show the
             ' currency name from the invoice form instead of a fixed caption, while 0, 1, 2 and 5
             ' share the fixed captions.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.cboRateID) - ResourceReader.ReadInt32(219840)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboRateID) - ResourceReader.ReadInt32(219840)
                 Case 0
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325544))
                 Case 1
@@ -57,33 +57,33 @@ Partial Public Class arReceiptA410
                 Case 2
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325644))
                 Case 3
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
                 Case 4
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
                 Case 5
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325741))
                 Case 6
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
                 Case 7
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
                 Case 8
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
             End Select
         End If
 
-        condition = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference), "", ResourceReader.ReadInt32(219844) <> 0) = ResourceReader.ReadInt32(219848)
+        condition = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtReference), "", ResourceReader.ReadInt32(219844) <> 0) = ResourceReader.ReadInt32(219848)
         ' Visibility changes only when the reference test holds; otherwise lblReference keeps its
         ' current state.
         If condition Then Holder009.Apply(lblReference, ResourceReader.ReadInt32(219852) <> 0)
 
         ' The primary bank code is used only for the matching record index. The alternate code is
         ' tried only when this test fails, and if both fail LblCodeBanque keeps its earlier text.
-        condition = (_recordIndex = ResourceReader.ReadInt32(219856)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCode)), "", ResourceReader.ReadInt32(219860) <> 0) = ResourceReader.ReadInt32(219864), 1, 0) = ResourceReader.ReadInt32(219868))
+        condition = (_recordIndex = ResourceReader.ReadInt32(219856)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBankCode)), "", ResourceReader.ReadInt32(219860) <> 0) = ResourceReader.ReadInt32(219864), 1, 0) = ResourceReader.ReadInt32(219868))
         If condition Then
-            TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCode))
+            TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBankCode))
         Else
-            condition = (If(_recordIndex = ResourceReader.ReadInt32(219872), 1, 0) = ResourceReader.ReadInt32(219876)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCodeAlt)), "", ResourceReader.ReadInt32(219880) <> 0) = ResourceReader.ReadInt32(219884), 1, 0) = ResourceReader.ReadInt32(219888))
-            If condition Then TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCodeAlt))
+            condition = (If(_recordIndex = ResourceReader.ReadInt32(219872), 1, 0) = ResourceReader.ReadInt32(219876)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBankCodeAlt)), "", ResourceReader.ReadInt32(219880) <> 0) = ResourceReader.ReadInt32(219884), 1, 0) = ResourceReader.ReadInt32(219888))
+            If condition Then TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBankCodeAlt))
         End If
 
         ' When this test fails, the logo checkbox is not consulted. The second logo name is tried,
@@ -91,7 +91,7 @@ Partial Public Class arReceiptA410
         condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName))
         Dim flag As Boolean
         If condition Then
-            flag = BoolConverter.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
+            flag = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If flag Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(219892) <> 0)
@@ -258,7 +258,7 @@ Partial Public Class arReceiptA410
 
         ' The form is read once here, so every client, amount and date field below comes from the
         ' same instance.
-        invoiceForm = ReportContext.ActiveDocument.frmInvoiceDetail
+        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
         ' The copy field gets the same client text through a different setter. Its visibility is
         ' decided later by chkShowClientCopy, so its text is set even when it ends up hidden.
