@@ -26,23 +26,23 @@ Partial Public Class arReceiptA401
             With ReportContext.ActiveDocument.InvoiceDetail
                 ' With amounts hidden, each figure shows the screen's txtEmptyValue instead,
                 ' and the amount in words is left empty.
-                If BoolConverter.Invoke(.chkShowAmounts) Then
-                    Call ProtectedSelfHolder040.Invoke(Me.txtTotal, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtTotal)), StringTable2.GetString(9062)))
-                    Call ProtectedSelfHolder040.Invoke(Me.txtAdvance, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtAdvance)), StringTable2.GetString(9062)))
-                    Call TextSetter.Invoke(Me.lblCustomer, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(.txtCustomer), StringTable2.GetString(10647)))
-                    Call ProtectedSelfHolder040.Invoke(Me.txtPaid, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtPaid)), StringTable2.GetString(9062)))
-                    Call ProtectedSelfHolder040.Invoke(Me.txtTaxWithheld, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtTaxWithheld)), StringTable2.GetString(9062)))
-                    If ReceiptHolder.Invoke(.cboDocumentType) = ResourceReader.ReadInt32(185640) Then
-                        Call ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtTotal)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtPaid)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtTaxWithheld)), StringTable2.GetString(9062)))
+                If BoolConverter.Invoke(._chkPrintMoney) Then
+                    Call ProtectedSelfHolder040.Invoke(Me.txtTotal, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(._grandTotalTextBox)), StringTable2.GetString(9062)))
+                    Call ProtectedSelfHolder040.Invoke(Me.txtAdvance, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(._signMoneyTextBox)), StringTable2.GetString(9062)))
+                    Call TextSetter.Invoke(Me.lblCustomer, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(._customerNameTextBox), StringTable2.GetString(10647)))
+                    Call ProtectedSelfHolder040.Invoke(Me.txtPaid, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtAmountPaid)), StringTable2.GetString(9062)))
+                    Call ProtectedSelfHolder040.Invoke(Me.txtTaxWithheld, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtWithholdingAmount)), StringTable2.GetString(9062)))
+                    If ReceiptHolder.Invoke(.cmbInvoiceType) = ResourceReader.ReadInt32(185640) Then
+                        Call ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(._grandTotalTextBox)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtPaid)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtTaxWithheld)), StringTable2.GetString(9062)))
                     Else
-                        Call ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtTotal)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtPaid)), StringTable2.GetString(9062)))
+                        Call ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(._grandTotalTextBox)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtPaid)), StringTable2.GetString(9062)))
                     End If
-                    Call ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtNetAmount)), StringTable2.GetString(9062)))
+                    Call ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(._netTotalTextBox)), StringTable2.GetString(9062)))
                     Call ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Execute(DoubleConverter.Execute(TextConverter.Invoke(Me.txtNetAmount)))))
                     If BoolConverter.Invoke(.chkShowPaymentTerms) Then
                         ' Payment terms print only when the screen's box is ticked; otherwise
                         ' the field is blanked.
-                        Call ProtectedSelfHolder040.Invoke(Me.txtPaymentTerms, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(.txtPaymentTerms)), StringTable2.GetString(232), "")))
+                        Call ProtectedSelfHolder040.Invoke(Me.txtPaymentTerms, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(._conditionTextBox)), StringTable2.GetString(232), "")))
                     Else
                         Call ProtectedSelfHolder040.Invoke(Me.txtPaymentTerms, "")
                     End If
@@ -50,7 +50,7 @@ Partial Public Class arReceiptA401
                     ' Modes 2–4 also fill bank and reference and set the visibility of their
                     ' labels. Modes 0 and 1 leave those fields as they were. Any other value
                     ' changes none of the four boxes.
-                    Select Case ReceiptHolder.Invoke(.cboPaymentMode)
+                    Select Case ReceiptHolder.Invoke(._payMethodComboBox)
                         Case 0
                             Call SlotHolder053.Invoke(Me.chkCash, ResourceReader.ReadInt32(185644) <> 0)
                             Call SlotHolder053.Invoke(Me.chkCheck, ResourceReader.ReadInt32(185648) <> 0)
@@ -66,8 +66,8 @@ Partial Public Class arReceiptA401
                             Call SlotHolder053.Invoke(Me.chkCheck, ResourceReader.ReadInt32(185680) <> 0)
                             Call SlotHolder053.Invoke(Me.chkCard, ResourceReader.ReadInt32(185684) <> 0)
                             Call SlotHolder053.Invoke(Me.chkTransfer, ResourceReader.ReadInt32(185688) <> 0)
-                            Call ProtectedSelfHolder040.Invoke(Me.txtBank, Holder116.Invoke(.cboBank))
-                            Call ProtectedSelfHolder040.Invoke(Me.txtReference, Holder045.Invoke(.txtReference))
+                            Call ProtectedSelfHolder040.Invoke(Me.txtBank, Holder116.Invoke(._bankComboBox))
+                            Call ProtectedSelfHolder040.Invoke(Me.txtReference, Holder045.Invoke(._referenceDocTextBox))
                             Call Holder009.Invoke(Me.lblBank, ResourceReader.ReadInt32(185692) <> 0)
                             Call Holder009.Invoke(Me.lblReference, ResourceReader.ReadInt32(185696) <> 0)
                         Case 3
@@ -75,8 +75,8 @@ Partial Public Class arReceiptA401
                             Call SlotHolder053.Invoke(Me.chkCheck, ResourceReader.ReadInt32(185704) <> 0)
                             Call SlotHolder053.Invoke(Me.chkCard, ResourceReader.ReadInt32(185708) <> 0)
                             Call SlotHolder053.Invoke(Me.chkTransfer, ResourceReader.ReadInt32(185712) <> 0)
-                            Call ProtectedSelfHolder040.Invoke(Me.txtBank, Holder116.Invoke(.cboBank))
-                            Call ProtectedSelfHolder040.Invoke(Me.txtReference, Holder045.Invoke(.txtReference))
+                            Call ProtectedSelfHolder040.Invoke(Me.txtBank, Holder116.Invoke(._bankComboBox))
+                            Call ProtectedSelfHolder040.Invoke(Me.txtReference, Holder045.Invoke(._referenceDocTextBox))
                             Call Holder009.Invoke(Me.lblBank, ResourceReader.ReadInt32(185716) <> 0)
                             Call Holder009.Invoke(Me.lblReference, ResourceReader.ReadInt32(185720) <> 0)
                         Case 4
@@ -84,18 +84,18 @@ Partial Public Class arReceiptA401
                             Call SlotHolder053.Invoke(Me.chkCheck, ResourceReader.ReadInt32(185728) <> 0)
                             Call SlotHolder053.Invoke(Me.chkCard, ResourceReader.ReadInt32(185732) <> 0)
                             Call SlotHolder053.Invoke(Me.chkTransfer, ResourceReader.ReadInt32(185736) <> 0)
-                            Call ProtectedSelfHolder040.Invoke(Me.txtBank, Holder116.Invoke(.cboBank))
-                            Call ProtectedSelfHolder040.Invoke(Me.txtReference, Holder045.Invoke(.txtReference))
+                            Call ProtectedSelfHolder040.Invoke(Me.txtBank, Holder116.Invoke(._bankComboBox))
+                            Call ProtectedSelfHolder040.Invoke(Me.txtReference, Holder045.Invoke(._referenceDocTextBox))
                             Call Holder009.Invoke(Me.lblBank, ResourceReader.ReadInt32(185740) <> 0)
                             Call Holder009.Invoke(Me.lblReference, ResourceReader.ReadInt32(185744) <> 0)
                     End Select
                     ' Remarks are filled only when amounts are shown; the hidden-amounts
                     ' branch leaves the field as it was.
-                    Call ProtectedSelfHolder040.Invoke(Me.txtRemarks, Holder045.Invoke(.txtRemarks))
+                    Call ProtectedSelfHolder040.Invoke(Me.txtRemarks, Holder045.Invoke(._remarkTextBox))
                 Else
                     Call ProtectedSelfHolder040.Invoke(Me.txtTotal, Holder045.Invoke(.txtEmptyValue))
                     Call ProtectedSelfHolder040.Invoke(Me.txtAdvance, Holder045.Invoke(.txtEmptyValue))
-                    Call TextSetter.Invoke(Me.lblCustomer, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(.txtCustomer), StringTable2.GetString(10647)))
+                    Call TextSetter.Invoke(Me.lblCustomer, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(._customerNameTextBox), StringTable2.GetString(10647)))
                     Call ProtectedSelfHolder040.Invoke(Me.txtPaid, Holder045.Invoke(.txtEmptyValue))
                     Call ProtectedSelfHolder040.Invoke(Me.txtTaxWithheld, Holder045.Invoke(.txtEmptyValue))
                     Call ProtectedSelfHolder040.Invoke(Me.txtBalance, Holder045.Invoke(.txtEmptyValue))
@@ -149,14 +149,14 @@ Partial Public Class arReceiptA401
                     ' The VAT line needs both Defaults.ShowVatLine and the screen's VAT
                     ' checkbox. lblVatNumber below depends only on the checkbox, with the same
                     ' text and its own font size.
-                    If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowVatNumber) Then
-                        Call TextSetter.Invoke(Me.lblVatLine, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtVatNumber), StringTable2.GetString(22572)))
+                    If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowTaxId) Then
+                        Call TextSetter.Invoke(Me.lblVatLine, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerTaxIdTextBox), StringTable2.GetString(22572)))
                         Call Holder0452.Invoke(Me.lblVatLine, SharedHolder015.Execute(StringTable2.GetString(295511), ResourceReader.ReadSingle(185792)))
                     End If
                 End If
 
-                If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowVatNumber) Then
-                    Call TextSetter.Invoke(Me.lblVatNumber, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtVatNumber), StringTable2.GetString(22572)))
+                If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowTaxId) Then
+                    Call TextSetter.Invoke(Me.lblVatNumber, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerTaxIdTextBox), StringTable2.GetString(22572)))
                     Call Holder0452.Invoke(Me.lblVatNumber, SharedHolder015.Execute(StringTable2.GetString(295511), ResourceReader.ReadSingle(185796)))
                 End If
             End With
@@ -165,13 +165,13 @@ Partial Public Class arReceiptA401
         ' This and everything below run on both paths of the document-id check.
         Call TextSetter.Invoke(Me.lblCompanyName, DayHolder.Execute("", Defaults.CompanyName))
 
-        Dim documentType As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType)
+        Dim documentType As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
         ' The document type only picks the text placed around the document number; the number
         ' itself comes from the screen either way.
         If documentType = ResourceReader.ReadInt32(185800) Then
-            Call TextSetter.Invoke(Me.lblDocumentNumber, InstanceHolder095.Execute(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentNumber), StringTable2.GetString(10647)))
+            Call TextSetter.Invoke(Me.lblDocumentNumber, InstanceHolder095.Execute(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), StringTable2.GetString(10647)))
         Else
-            Call TextSetter.Invoke(Me.lblDocumentNumber, InstanceHolder095.Execute(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentNumber), StringTable2.GetString(10647)))
+            Call TextSetter.Invoke(Me.lblDocumentNumber, InstanceHolder095.Execute(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), StringTable2.GetString(10647)))
         End If
 
         ' This overwrites the blank set in the first branch, so notes print even when the

@@ -39,55 +39,55 @@ Partial Public Class arReceiptA403
         Else
             objInvoice = ReportContext.ActiveDocument.InvoiceDetail
 
-            rst = objInvoice.chkShowAmounts.Checked
+            rst = objInvoice._chkPrintMoney.Checked
             If rst Then
                 ' CDbl raises an exception when the form field holds empty or non-numeric text,
                 ' which stops the report start.
-                txtInvoiceAmount.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text), StringTable2.GetString(9062))
-                txtDeposit.Text = Format(CDbl(objInvoice.txtDeposit.Text), StringTable2.GetString(9062))
+                txtInvoiceAmount.Text = Format(CDbl(objInvoice._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                txtDeposit.Text = Format(CDbl(objInvoice._signMoneyTextBox.Text), StringTable2.GetString(9062))
                 lblCurrency.Text = StringTable2.GetString(295484) & objInvoice.txtCurrency.Text & StringTable2.GetString(10647)
-                txtDiscount.Text = Format(CDbl(objInvoice.txtDiscount.Text), StringTable2.GetString(9062))
+                txtDiscount.Text = Format(CDbl(objInvoice._discountTextBox.Text), StringTable2.GetString(9062))
                 txtAdjustment.Text = Format(CDbl(objInvoice.txtAdjustment.Text), StringTable2.GetString(9062))
 
                 ' The adjustment is subtracted only for the receipt type matched here. For
                 ' example, invoice 1000, deposit 200, discount 50 and adjustment 30 give a balance
                 ' of 720 for that type and 750 for any other.
-                rst = objInvoice.cboReceiptType.SelectedIndex = ResourceReader.ReadInt32(193668)
+                rst = objInvoice.cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(193668)
                 If rst Then
                     ' Deposit, discount and adjustment are read back from the report fields just
                     ' formatted, so their format must stay readable by CDbl.
-                    txtBalance.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text) - CDbl(txtAdjustment.Text), StringTable2.GetString(9062))
+                    txtBalance.Text = Format(CDbl(objInvoice._grandTotalTextBox.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text) - CDbl(txtAdjustment.Text), StringTable2.GetString(9062))
                 Else
-                    txtBalance.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
+                    txtBalance.Text = Format(CDbl(objInvoice._grandTotalTextBox.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                 End If
 
-                txtAmountReceived.Text = Format(CDbl(objInvoice.txtAmountReceived.Text), StringTable2.GetString(9062))
+                txtAmountReceived.Text = Format(CDbl(objInvoice.txtAmountPaid.Text), StringTable2.GetString(9062))
                 ' CStr(CDbl(...)) turns the formatted text back into plain digits before
                 ' conversion. For example, a value of 1250.50 becomes "1250.5".
                 txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtAmountReceived.Text)))
             Else
                 ' With amounts hidden, each field shows the form's blank-amount text, but the
                 ' currency label is still filled.
-                txtInvoiceAmount.Text = objInvoice.txtBlankAmount.Text
-                txtDeposit.Text = objInvoice.txtBlankAmount.Text
+                txtInvoiceAmount.Text = objInvoice.txtEmptyValue.Text
+                txtDeposit.Text = objInvoice.txtEmptyValue.Text
                 lblCurrency.Text = StringTable2.GetString(295484) & objInvoice.txtCurrency.Text & StringTable2.GetString(10647)
-                txtDiscount.Text = objInvoice.txtBlankAmount.Text
-                txtAdjustment.Text = objInvoice.txtBlankAmount.Text
-                txtBalance.Text = objInvoice.txtBlankAmount.Text
-                txtAmountReceived.Text = objInvoice.txtBlankAmount.Text
+                txtDiscount.Text = objInvoice.txtEmptyValue.Text
+                txtAdjustment.Text = objInvoice.txtEmptyValue.Text
+                txtBalance.Text = objInvoice.txtEmptyValue.Text
+                txtAmountReceived.Text = objInvoice.txtEmptyValue.Text
                 txtAmountInWords.Text = ""
             End If
 
-            rst = objInvoice.chkShowRemarks.Checked
+            rst = objInvoice._printRemarkCheckBox.Checked
             If rst Then
-                txtRemarks.Text = "" & Trim(objInvoice.txtRemarks.Text.Replace(StringTable2.GetString(232), ""))
+                txtRemarks.Text = "" & Trim(objInvoice._remarkTextBox.Text.Replace(StringTable2.GetString(232), ""))
             Else
                 txtRemarks.Text = ""
             End If
 
             ' Only layouts 0 to 4 set label visibility. Any other index leaves the designed
             ' defaults, and payment method and cheque number are copied only for layouts 2 to 4.
-            Select Case objInvoice.cboLayout.SelectedIndex
+            Select Case objInvoice._printFormatComboBox.SelectedIndex
                 Case 0
                     lblSection1.Visible = ResourceReader.ReadInt32(193672) <> 0
                     lblSection2.Visible = ResourceReader.ReadInt32(193676) <> 0
@@ -103,8 +103,8 @@ Partial Public Class arReceiptA403
                     lblSection2.Visible = ResourceReader.ReadInt32(193708) <> 0
                     lblSection3.Visible = ResourceReader.ReadInt32(193712) <> 0
                     lblSection4.Visible = ResourceReader.ReadInt32(193716) <> 0
-                    txtPaymentMethod.Text = objInvoice.cboPaymentMethod.Text
-                    txtChequeNo.Text = objInvoice.txtChequeNo.Text
+                    txtPaymentMethod.Text = objInvoice._payMethodComboBox.Text
+                    txtChequeNo.Text = objInvoice._bankRefTextBox.Text
                     lblPaymentMethod.Visible = ResourceReader.ReadInt32(193720) <> 0
                     lblChequeNo.Visible = ResourceReader.ReadInt32(193724) <> 0
                 Case 3
@@ -112,8 +112,8 @@ Partial Public Class arReceiptA403
                     lblSection2.Visible = ResourceReader.ReadInt32(193732) <> 0
                     lblSection3.Visible = ResourceReader.ReadInt32(193736) <> 0
                     lblSection4.Visible = ResourceReader.ReadInt32(193740) <> 0
-                    txtPaymentMethod.Text = objInvoice.cboPaymentMethod.Text
-                    txtChequeNo.Text = objInvoice.txtChequeNo.Text
+                    txtPaymentMethod.Text = objInvoice._payMethodComboBox.Text
+                    txtChequeNo.Text = objInvoice._bankRefTextBox.Text
                     lblPaymentMethod.Visible = ResourceReader.ReadInt32(193744) <> 0
                     lblChequeNo.Visible = ResourceReader.ReadInt32(193748) <> 0
                 Case 4
@@ -121,13 +121,13 @@ Partial Public Class arReceiptA403
                     lblSection2.Visible = ResourceReader.ReadInt32(193756) <> 0
                     lblSection3.Visible = ResourceReader.ReadInt32(193760) <> 0
                     lblSection4.Visible = ResourceReader.ReadInt32(193764) <> 0
-                    txtPaymentMethod.Text = objInvoice.cboPaymentMethod.Text
-                    txtChequeNo.Text = objInvoice.txtChequeNo.Text
+                    txtPaymentMethod.Text = objInvoice._payMethodComboBox.Text
+                    txtChequeNo.Text = objInvoice._bankRefTextBox.Text
                     lblPaymentMethod.Visible = ResourceReader.ReadInt32(193768) <> 0
                     lblChequeNo.Visible = ResourceReader.ReadInt32(193772) <> 0
             End Select
 
-            txtReceivedFrom.Text = objInvoice.txtReceivedFrom.Text
+            txtReceivedFrom.Text = objInvoice._customerNameTextBox.Text
 
             ' Logo
             rst = RecordStore.Defaults.ShowLogo
@@ -183,16 +183,16 @@ Partial Public Class arReceiptA403
             If blnFound Then
                 ' The print date needs both the company setting and the form's checkbox. The
                 ' receipt date below needs only the checkbox.
-                rst = ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate.Checked
+                rst = ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked
                 If rst Then
-                    lblPrintDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                    lblPrintDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                     lblPrintDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(193820))
                 End If
             End If
 
-            blnFound = ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate.Checked
+            blnFound = ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked
             If blnFound Then
-                lblReceiptDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                lblReceiptDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                 lblReceiptDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(193824))
             End If
 
@@ -203,14 +203,14 @@ Partial Public Class arReceiptA403
         lblCompanyName.Text = "" & RecordStore.Defaults.CompanyName
 
         ' Title
-        receiptType = ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType.SelectedIndex
+        receiptType = ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
         ' ReportContext.ActiveDocument.InvoiceDetail is read on both branches, so an active invoice form
         ' must exist even when the reference is empty.
         blnFound = receiptType = ResourceReader.ReadInt32(193828)
         If blnFound Then
-            lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
+            lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         Else
-            lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
+            lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End If
 
         ' Note
@@ -226,7 +226,7 @@ Partial Public Class arReceiptA403
         End If
 
         ' Receipt Reference
-        lblReceiptRef.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
+        lblReceiptRef.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
     End Sub
 
 End Class

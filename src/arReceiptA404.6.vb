@@ -15,13 +15,13 @@ Partial Public Class arReceiptA404
         Dim detailForm As frmInvoiceDetail
         ' chkReceiptType is turned into 1 or 0 and compared with a stored number. The result picks
         ' one of the two title tables below.
-        Dim showBlock As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkReceiptType), 1, 0) = ResourceReader.ReadInt32(198116))
+        Dim showBlock As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(198116))
         If showBlock Then
             ' The case value is the document type minus a base read at run time. The two branches
             ' subtract different bases (198120 here, 198140 below), so the same case number need
             ' not match the same combo entry in both. Values outside 0 to 8 set nothing. Cases 3,
             ' 4, 6, 7 and 8 leave txtSubtitle untouched.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(198120)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(198120)
                 Case 0
                     TextSetter.Invoke(txtTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(txtSubtitle, StringTable2.GetString(324327))
@@ -62,7 +62,7 @@ Partial Public Class arReceiptA404
             ' This branch never sets txtSubtitle. Cases 2, 3, 4, 6, 7 and 8 print whatever is
             ' typed in the form's txtDocumentTitle, and only 0, 1 and 5 use fixed strings. Case 5
             ' uses a different string from case 5 in the branch above.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(198140)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(198140)
                 Case 0
                     TextSetter.Invoke(txtTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
@@ -94,7 +94,7 @@ Partial Public Class arReceiptA404
         End If
 
         ' When this test fails, lblNote is not touched.
-        showBlock = SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark), "", ResourceReader.ReadInt32(198144) <> 0) = ResourceReader.ReadInt32(198148)
+        showBlock = SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox), "", ResourceReader.ReadInt32(198144) <> 0) = ResourceReader.ReadInt32(198148)
         If showBlock Then
             Holder009.Invoke(lblNote, ResourceReader.ReadInt32(198152) <> 0)
         End If
@@ -102,15 +102,15 @@ Partial Public Class arReceiptA404
         ' In VB "=" binds tighter than "And", so this reads as (_reportSeed = value) And (content
         ' test). And does not short-circuit, so both operands always run. The test runs on the
         ' SlotHolder070 form of txtContent1, but the raw Holder045 text is what gets printed.
-        showBlock = _reportSeed = ResourceReader.ReadInt32(198156) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent1)), "", ResourceReader.ReadInt32(198160) <> 0) = ResourceReader.ReadInt32(198164), 1, 0) = ResourceReader.ReadInt32(198168))
+        showBlock = _reportSeed = ResourceReader.ReadInt32(198156) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(198160) <> 0) = ResourceReader.ReadInt32(198164), 1, 0) = ResourceReader.ReadInt32(198168))
         If showBlock Then
-            TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent1))
+            TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
         Else
             ' This is tried only when the txtContent1 test fails. If this test also fails,
             ' txtContent is not written.
-            showBlock = (If(_reportSeed = ResourceReader.ReadInt32(198172), 1, 0) = ResourceReader.ReadInt32(198176)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent2)), "", ResourceReader.ReadInt32(198180) <> 0) = ResourceReader.ReadInt32(198184), 1, 0) = ResourceReader.ReadInt32(198188))
+            showBlock = (If(_reportSeed = ResourceReader.ReadInt32(198172), 1, 0) = ResourceReader.ReadInt32(198176)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(198180) <> 0) = ResourceReader.ReadInt32(198184), 1, 0) = ResourceReader.ReadInt32(198188))
             If showBlock Then
-                TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent2))
+                TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
             End If
         End If
 
@@ -121,7 +121,7 @@ Partial Public Class arReceiptA404
         showBlock = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim flag As Boolean
         If showBlock Then
-            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If flag Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(198192) <> 0)
@@ -304,39 +304,39 @@ Partial Public Class arReceiptA404
         ' From here on, fields are read through this captured reference instead of
         ' ReportContext.ActiveDocument.InvoiceDetail.
         detailForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtReceiptNumber)))
+        ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm._invoiceIdTextBox)))
         ' The barcode receives the receipt number whether or not chkBarcode is ticked; only its
         ' visibility depends on that box.
-        ClosingHolder.Invoke(bcReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtReceiptNumber)))
-        ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtRemark)))
+        ClosingHolder.Invoke(bcReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm._invoiceIdTextBox)))
+        ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Execute(Holder045.Invoke(detailForm._remarkTextBox)))
         ' When this test fails, txtCustomerCode is set to an empty string rather than left as it
         ' was.
-        flag = SlotHolder078.Execute(PloverHolder.Invoke(detailForm.txtCustomerCode), ResourceReader.ReadInt32(198644), ResourceReader.ReadInt32(198648) <> 0)
+        flag = SlotHolder078.Execute(PloverHolder.Invoke(detailForm._customerIdTextBox), ResourceReader.ReadInt32(198644), ResourceReader.ReadInt32(198648) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Invoke(txtCustomerCode, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtCustomerCode)))
+            ProtectedSelfHolder040.Invoke(txtCustomerCode, SelfHolder042.Execute(Holder045.Invoke(detailForm._customerIdTextBox)))
         Else
             ProtectedSelfHolder040.Invoke(txtCustomerCode, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm.txtCustomerName))))
-        ProtectedSelfHolder040.Invoke(txtCustomerAddress, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm.txtCustomerAddress))))
-        ProtectedSelfHolder040.Invoke(txtPhone, DayHolder.Execute("", Holder045.Invoke(detailForm.txtPhone)))
+        ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm._customerNameTextBox))))
+        ProtectedSelfHolder040.Invoke(txtCustomerAddress, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm._customerAddressTextBox))))
+        ProtectedSelfHolder040.Invoke(txtPhone, DayHolder.Execute("", Holder045.Invoke(detailForm._telephoneTextBox)))
         ' This test reads txtCustomerName. When it fails, txtDeliveryAddress is not written at
         ' all.
-        flag = SlotHolder078.Execute(PloverHolder.Invoke(detailForm.txtCustomerName), ResourceReader.ReadInt32(198652), ResourceReader.ReadInt32(198656) <> 0)
+        flag = SlotHolder078.Execute(PloverHolder.Invoke(detailForm._customerNameTextBox), ResourceReader.ReadInt32(198652), ResourceReader.ReadInt32(198656) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm.txtAddress))
+            ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm._addressTextBox))
         End If
-        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Execute("", Holder045.Invoke(detailForm.txtAmount)))
+        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Execute("", Holder045.Invoke(detailForm._grandTotalTextBox)))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Execute("", Holder045.Invoke(detailForm.txtAmountInWords)))
         ' The issue date passes through three conversions before formatting, while the due date is
         ' formatted straight from its picker. Each uses its own format code read at run time.
-        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(detailForm.dtpIssueDate)))), ResourceReader.ReadInt32(198660))))
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(detailForm.dtpDueDate), ResourceReader.ReadInt32(198664))))
-        ProtectedSelfHolder040.Invoke(txtCashier, DayHolder.Execute("", Holder045.Invoke(detailForm.txtCashier)))
+        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(detailForm._dateInvoicePicker)))), ResourceReader.ReadInt32(198660))))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(detailForm._dateDuePicker), ResourceReader.ReadInt32(198664))))
+        ProtectedSelfHolder040.Invoke(txtCashier, DayHolder.Execute("", Holder045.Invoke(detailForm._employeeNameTextBox)))
 
         ' Both branches write the visibility flag, so the control's state never carries over from
         ' before this call.
-        flag = BoolConverter.Invoke(detailForm.chkBarcode)
+        flag = BoolConverter.Invoke(detailForm._printBarcodeCheckBox)
         If flag Then
             Holder009.Invoke(bcReceiptNumber, ResourceReader.ReadInt32(198668) <> 0)
         Else
@@ -345,7 +345,7 @@ Partial Public Class arReceiptA404
 
         ' The value box and its label get separate flags, and both are written in either branch,
         ' so the pair always changes together.
-        flag = BoolConverter.Invoke(detailForm.chkIssueDate)
+        flag = BoolConverter.Invoke(detailForm._dateInvoiceCheckBox)
         If flag Then
             Holder009.Invoke(txtIssueDate, ResourceReader.ReadInt32(198676) <> 0)
             Holder009.Invoke(lblIssueDate, ResourceReader.ReadInt32(198680) <> 0)
@@ -354,7 +354,7 @@ Partial Public Class arReceiptA404
             Holder009.Invoke(lblIssueDate, ResourceReader.ReadInt32(198688) <> 0)
         End If
 
-        flag = BoolConverter.Invoke(detailForm.chkDueDate)
+        flag = BoolConverter.Invoke(detailForm._dateDueCheckBox)
         If flag Then
             Holder009.Invoke(txtDueDate, ResourceReader.ReadInt32(198692) <> 0)
             Holder009.Invoke(lblDueDate, ResourceReader.ReadInt32(198696) <> 0)

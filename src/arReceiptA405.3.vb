@@ -27,46 +27,46 @@ Partial Public Class arReceiptA405
 			blankForm = InvoiceDetailFormHolder.Form
 		Else
 			detailForm = ReportContext.ActiveDocument.InvoiceDetail
-			x = BoolConverter.Invoke(detailForm.chkShowAmounts)
+			x = BoolConverter.Invoke(detailForm._chkPrintMoney)
 			If x Then
-				ProtectedSelfHolder040.Invoke(txtAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtAmount)), StringTable2.GetString(9062)))
-				ProtectedSelfHolder040.Invoke(txtDiscount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtDiscountAmount)), StringTable2.GetString(9062)))
-				TextSetter.Invoke(lblVatRate, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Invoke(detailForm.txtVatRate), StringTable2.GetString(10647)))
-				ProtectedSelfHolder040.Invoke(txtDeposit, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtDeposit)), StringTable2.GetString(9062)))
+				ProtectedSelfHolder040.Invoke(txtAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._grandTotalTextBox)), StringTable2.GetString(9062)))
+				ProtectedSelfHolder040.Invoke(txtDiscount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._discountTextBox)), StringTable2.GetString(9062)))
+				TextSetter.Invoke(lblVatRate, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Invoke(detailForm._vatRateTextBox), StringTable2.GetString(10647)))
+				ProtectedSelfHolder040.Invoke(txtDeposit, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._signMoneyTextBox)), StringTable2.GetString(9062)))
 				ProtectedSelfHolder040.Invoke(txtWithholding, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtWithholdingAmount)), StringTable2.GetString(9062)))
-				x = ReceiptHolder.Invoke(detailForm.cboPaymentType) = ResourceReader.ReadInt32(201164)
+				x = ReceiptHolder.Invoke(detailForm._paymentTypeComboBox) = ResourceReader.ReadInt32(201164)
 				If x Then
 					' The discount, deposit and withholding are read back from this report's
 					' own boxes, not from the form. So the net uses the values as formatted
 					' and shown, and the lines filling those boxes must stay above this one.
 					' For example, amount 100, discount 10, deposit 20 and withholding 5 give
 					' a net of 65 on this branch.
-					ProtectedSelfHolder040.Invoke(txtNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtAmount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDiscount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDeposit)) - DoubleConverter.Invoke(TextConverter.Invoke(txtWithholding)), StringTable2.GetString(9062)))
+					ProtectedSelfHolder040.Invoke(txtNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._grandTotalTextBox)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDiscount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDeposit)) - DoubleConverter.Invoke(TextConverter.Invoke(txtWithholding)), StringTable2.GetString(9062)))
 				Else
 					' On other payment types the withholding is still printed but is not
 					' subtracted, so the same figures give a net of 70.
-					ProtectedSelfHolder040.Invoke(txtNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtAmount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDiscount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDeposit)), StringTable2.GetString(9062)))
+					ProtectedSelfHolder040.Invoke(txtNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._grandTotalTextBox)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDiscount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDeposit)), StringTable2.GetString(9062)))
 				End If
-				ProtectedSelfHolder040.Invoke(txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtTotal)), StringTable2.GetString(9062)))
+				ProtectedSelfHolder040.Invoke(txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._grandTotalTextBox)), StringTable2.GetString(9062)))
 				' The words come from the text already placed in txtTotal, so this has to
 				' follow the line that fills it.
 				ProtectedSelfHolder040.Invoke(txtTotalInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Invoke(txtTotal)))))
 				x = BoolConverter.Invoke(detailForm.chkReference)
 				If x Then
-					ProtectedSelfHolder040.Invoke(txtReference, DayHolder.Invoke("", PolicyHolder.Invoke(SelfHolder042.Invoke(Holder045.Invoke(detailForm.txtReference), StringTable2.GetString(232), ""))))
+					ProtectedSelfHolder040.Invoke(txtReference, DayHolder.Invoke("", PolicyHolder.Invoke(SelfHolder042.Invoke(Holder045.Invoke(detailForm._referenceDocTextBox), StringTable2.GetString(232), ""))))
 				Else
 					ProtectedSelfHolder040.Invoke(txtReference, "")
 				End If
 			Else
 				' With amounts hidden, every amount box gets the same blank text from the
 				' form, and the total in words is left empty.
-				ProtectedSelfHolder040.Invoke(txtAmount, Holder045.Invoke(detailForm.txtBlankAmount))
-				ProtectedSelfHolder040.Invoke(txtDiscount, Holder045.Invoke(detailForm.txtBlankAmount))
-				TextSetter.Invoke(lblVatRate, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Invoke(detailForm.txtVatRate), StringTable2.GetString(10647)))
-				ProtectedSelfHolder040.Invoke(txtDeposit, Holder045.Invoke(detailForm.txtBlankAmount))
-				ProtectedSelfHolder040.Invoke(txtWithholding, Holder045.Invoke(detailForm.txtBlankAmount))
-				ProtectedSelfHolder040.Invoke(txtNetAmount, Holder045.Invoke(detailForm.txtBlankAmount))
-				ProtectedSelfHolder040.Invoke(txtTotal, Holder045.Invoke(detailForm.txtBlankAmount))
+				ProtectedSelfHolder040.Invoke(txtAmount, Holder045.Invoke(detailForm.txtEmptyValue))
+				ProtectedSelfHolder040.Invoke(txtDiscount, Holder045.Invoke(detailForm.txtEmptyValue))
+				TextSetter.Invoke(lblVatRate, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Invoke(detailForm._vatRateTextBox), StringTable2.GetString(10647)))
+				ProtectedSelfHolder040.Invoke(txtDeposit, Holder045.Invoke(detailForm.txtEmptyValue))
+				ProtectedSelfHolder040.Invoke(txtWithholding, Holder045.Invoke(detailForm.txtEmptyValue))
+				ProtectedSelfHolder040.Invoke(txtNetAmount, Holder045.Invoke(detailForm.txtEmptyValue))
+				ProtectedSelfHolder040.Invoke(txtTotal, Holder045.Invoke(detailForm.txtEmptyValue))
 				ProtectedSelfHolder040.Invoke(txtTotalInWords, "")
 			End If
 			x = RecordStore.Defaults.ShowLogo
@@ -120,14 +120,14 @@ Partial Public Class arReceiptA405
 		' The footer, receipt number caption and notes are set on both paths, including the
 		' blanked one.
 		TextSetter.Invoke(lblFooter, DayHolder.Invoke("", RecordStore.Defaults.FooterText))
-		paymentType = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboPaymentType)
+		paymentType = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._paymentTypeComboBox)
 		' Only the caption changes with the payment type; the receipt number printed after it
 		' is the same.
 		y = paymentType = ResourceReader.ReadInt32(201216)
 		If y Then
-			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber), StringTable2.GetString(10647)))
+			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), StringTable2.GetString(10647)))
 		Else
-			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber), StringTable2.GetString(10647)))
+			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), StringTable2.GetString(10647)))
 		End If
 		ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Defaults.NotesText)))
 	End Sub

@@ -16,9 +16,9 @@ Partial Public Class arReceiptA405
         ' branch subtracts its own read offset from the combo value, so the same selection can
         ' land on different cases in the two branches. A result outside 0 to 8 matches no case and
         ' leaves the title and subtitle unchanged.
-        Dim blnCondition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkOfficialReceipt), 1, 0) = ResourceReader.ReadInt32(201220))
+        Dim blnCondition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(201220))
         If blnCondition Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(201224)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(201224)
                 Case 0
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
@@ -51,7 +51,7 @@ Partial Public Class arReceiptA405
             ' Cases 0, 1, 2 and 5 use the same title keys as the official branch. Cases 3, 4, 6, 7
             ' and 8 take the title from the form's txtReceiptCaption instead. The subtitle key per
             ' case follows the official branch.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(201228)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(201228)
                 Case 0
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
@@ -83,16 +83,16 @@ Partial Public Class arReceiptA405
         End If
         ' lblAddressNote is touched only when this condition holds. Otherwise it keeps whatever
         ' state it already had.
-        blnCondition = (SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtAddress), "", ResourceReader.ReadInt32(201232) <> 0) = ResourceReader.ReadInt32(201236))
+        blnCondition = (SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._addressTextBox), "", ResourceReader.ReadInt32(201232) <> 0) = ResourceReader.ReadInt32(201236))
         If blnCondition Then
             Holder009.Invoke(Me.lblAddressNote, ResourceReader.ReadInt32(201240) <> 0)
         End If
         ' The order number is tried first. The quotation number is checked only when the
         ' order-number condition fails, so an order number always wins when both qualify. If
         ' neither qualifies, txtOrderReference is left as it was.
-        blnCondition = (_reportCode = ResourceReader.ReadInt32(201244)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNo)), "", ResourceReader.ReadInt32(201248) <> 0) = ResourceReader.ReadInt32(201252), 1, 0) = ResourceReader.ReadInt32(201256))
+        blnCondition = (_reportCode = ResourceReader.ReadInt32(201244)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber)), "", ResourceReader.ReadInt32(201248) <> 0) = ResourceReader.ReadInt32(201252), 1, 0) = ResourceReader.ReadInt32(201256))
         If blnCondition Then
-            TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNo))
+            TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber))
         Else
             blnCondition = (If(_reportCode = ResourceReader.ReadInt32(201260), 1, 0) = ResourceReader.ReadInt32(201264)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtQuotationNo)), "", ResourceReader.ReadInt32(201268) <> 0) = ResourceReader.ReadInt32(201272), 1, 0) = ResourceReader.ReadInt32(201276))
             If blnCondition Then
@@ -106,7 +106,7 @@ Partial Public Class arReceiptA405
         blnCondition = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim blnResult As Boolean
         If blnCondition Then
-            blnResult = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkPrintLogo)
+            blnResult = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If blnResult Then
                 ' The image is loaded from the same joined path that was tested just above. Only
                 ' this path calls AssetHolder2; the two fallbacks call RouteHolder instead.
@@ -290,32 +290,32 @@ Partial Public Class arReceiptA405
         ' The form reference is cached once so the customer, invoice and date fields below all
         ' read from the same instance.
         frmMaster = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtCustomerName)))
+        ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frmMaster._customerNameTextBox)))
         ' The delivery name always receives the customer name. Whether it appears is decided later
         ' by chkPrintDeliveryName.
-        ClosingHolder.Invoke(Me.txtDeliveryName, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtCustomerName)))
-        ProtectedSelfHolder040.Invoke(Me.txtCustomerAddress, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtAddress)))
+        ClosingHolder.Invoke(Me.txtDeliveryName, SelfHolder042.Call(Holder045.Invoke(frmMaster._customerNameTextBox)))
+        ProtectedSelfHolder040.Invoke(Me.txtCustomerAddress, SelfHolder042.Call(Holder045.Invoke(frmMaster._addressTextBox)))
         ' In the else branch, txtContact is set to an empty string instead of being left alone.
         ' This way a value from an earlier run does not carry over when the check on the contact
         ' person fails.
-        blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster.txtContactPerson), ResourceReader.ReadInt32(201736), ResourceReader.ReadInt32(201740) <> 0)
+        blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster.txtAttention), ResourceReader.ReadInt32(201736), ResourceReader.ReadInt32(201740) <> 0)
         If blnResult Then
-            ProtectedSelfHolder040.Invoke(Me.txtContact, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtContactPerson)))
+            ProtectedSelfHolder040.Invoke(Me.txtContact, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtAttention)))
         Else
             ProtectedSelfHolder040.Invoke(Me.txtContact, "")
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtInvoiceNo, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frmMaster.txtInvoiceNo))))
+        ProtectedSelfHolder040.Invoke(Me.txtInvoiceNo, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frmMaster._invoiceIdTextBox))))
         ProtectedSelfHolder040.Invoke(Me.txtPONumber, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frmMaster.txtPONumber))))
-        ProtectedSelfHolder040.Invoke(Me.txtTerms, DayHolder.Call("", Holder045.Invoke(frmMaster.cboTerms)))
-        blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster.txtInvoiceNo), ResourceReader.ReadInt32(201744), ResourceReader.ReadInt32(201748) <> 0)
+        ProtectedSelfHolder040.Invoke(Me.txtTerms, DayHolder.Call("", Holder045.Invoke(frmMaster._conditionTextBox)))
+        blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster._invoiceIdTextBox), ResourceReader.ReadInt32(201744), ResourceReader.ReadInt32(201748) <> 0)
         If blnResult Then
-            ProtectedSelfHolder040.Invoke(Me.txtSalesman, Holder045.Invoke(frmMaster.txtAddressBlock))
+            ProtectedSelfHolder040.Invoke(Me.txtSalesman, Holder045.Invoke(frmMaster._addressTextBox))
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtShipTo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtShipToAddress)))
-        ProtectedSelfHolder040.Invoke(Me.txtRemarks, DayHolder.Call("", Holder045.Invoke(frmMaster.txtRemarksEntry)))
-        ProtectedSelfHolder040.Invoke(Me.txtInvoiceDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frmMaster.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(201752), DateFormat))))
-        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frmMaster.dtpDueDate), CType(ResourceReader.ReadInt32(201756), DateFormat))))
-        ProtectedSelfHolder040.Invoke(Me.txtReferenceNo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtReferenceNo)))
+        ProtectedSelfHolder040.Invoke(Me.txtShipTo, DayHolder.Call("", Holder045.Invoke(frmMaster._customerAddressTextBox)))
+        ProtectedSelfHolder040.Invoke(Me.txtRemarks, DayHolder.Call("", Holder045.Invoke(frmMaster._remarkTextBox)))
+        ProtectedSelfHolder040.Invoke(Me.txtInvoiceDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frmMaster._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(201752), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frmMaster._dateDuePicker), CType(ResourceReader.ReadInt32(201756), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtReferenceNo, DayHolder.Call("", Holder045.Invoke(frmMaster._referenceDocTextBox)))
         ' Each print option sets the value box together with its label, so the two always change
         ' in step. Delivery name has no label of its own here.
         blnResult = BoolConverter.Invoke(frmMaster.chkPrintDeliveryName)
@@ -324,7 +324,7 @@ Partial Public Class arReceiptA405
         Else
             Holder009.Invoke(Me.txtDeliveryName, ResourceReader.ReadInt32(201764) <> 0)
         End If
-        blnResult = BoolConverter.Invoke(frmMaster.chkPrintInvoiceDate)
+        blnResult = BoolConverter.Invoke(frmMaster._dateInvoiceCheckBox)
         If blnResult Then
             Holder009.Invoke(Me.txtInvoiceDate, ResourceReader.ReadInt32(201768) <> 0)
             Holder009.Invoke(Me.lblInvoiceDate, ResourceReader.ReadInt32(201772) <> 0)
@@ -332,7 +332,7 @@ Partial Public Class arReceiptA405
             Holder009.Invoke(Me.txtInvoiceDate, ResourceReader.ReadInt32(201776) <> 0)
             Holder009.Invoke(Me.lblInvoiceDate, ResourceReader.ReadInt32(201780) <> 0)
         End If
-        blnResult = BoolConverter.Invoke(frmMaster.chkPrintDueDate)
+        blnResult = BoolConverter.Invoke(frmMaster._dateDueCheckBox)
         If blnResult Then
             Holder009.Invoke(Me.txtDueDate, ResourceReader.ReadInt32(201784) <> 0)
             Holder009.Invoke(Me.lblDueDate, ResourceReader.ReadInt32(201788) <> 0)

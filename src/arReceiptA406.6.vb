@@ -16,8 +16,8 @@ Partial Public Class arReceiptA406
         ' template index, shifted by an offset read from resources, onto cases 0 to 8. An
         ' index outside that range matches no case, and all three captions keep their designed
         ' text.
-        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkStandardNote) = (ResourceReader.ReadInt32(204676) <> 0) Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboTemplate) - ResourceReader.ReadInt32(204680)
+        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox) = (ResourceReader.ReadInt32(204676) <> 0) Then
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(204680)
                 Case 0
                     Me.txtVATInv1.Text = StringTable2.GetString(61895)
                     Me.txtVATInv2.Text = StringTable2.GetString(324327)
@@ -59,7 +59,7 @@ Partial Public Class arReceiptA406
         Else
             ' In this table several templates print the user's VAT note as the first caption
             ' instead of a fixed string.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboTemplate) - ResourceReader.ReadInt32(204700)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(204700)
                 Case 0
                     Me.txtVATInv1.Text = StringTable2.GetString(61895)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
@@ -91,20 +91,20 @@ Partial Public Class arReceiptA406
         End If
         ' Visibility is set here only when the buyer box is empty. Otherwise the control keeps
         ' its current state.
-        If ReportContext.ActiveDocument.InvoiceDetail.txtBuyer.Text = "" Then
+        If ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox.Text = "" Then
             Holder009.Invoke(Me.txtVATDemo2, ResourceReader.ReadInt32(204712) <> 0)
         End If
         ' _cacheLimit decides which demo text goes into the first demo field. If neither
         ' condition holds, the field keeps its text.
-        If _cacheLimit = ResourceReader.ReadInt32(204716) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDemoText1.Text) = "") = (ResourceReader.ReadInt32(204728) <> 0)) Then
-            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.InvoiceDetail.txtDemoText1.Text
-        ElseIf ((_cacheLimit = ResourceReader.ReadInt32(204732)) = (ResourceReader.ReadInt32(204736) <> 0)) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDemoText2.Text) = "") = (ResourceReader.ReadInt32(204748) <> 0)) Then
-            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.InvoiceDetail.txtDemoText2.Text
+        If _cacheLimit = ResourceReader.ReadInt32(204716) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox.Text) = "") = (ResourceReader.ReadInt32(204728) <> 0)) Then
+            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox.Text
+        ElseIf ((_cacheLimit = ResourceReader.ReadInt32(204732)) = (ResourceReader.ReadInt32(204736) <> 0)) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox.Text) = "") = (ResourceReader.ReadInt32(204748) <> 0)) Then
+            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox.Text
         End If
         ' The same path, the data folder text plus the product logo file, is tested here and
         ' loaded on the next matching line. Both places must stay in step.
         If SlotHolder115.Execute(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox) Then
                 Me.picLogo.Image = SelfHolder013.Execute(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(204752) <> 0)
                 AssetHolder2.Invoke(Me.picLogo)
@@ -203,49 +203,49 @@ Partial Public Class arReceiptA406
         Me.txtCompanyTaxCode.Text = "" & RecordStore.Product.TaxCode
         ' Keeps the entry form in a local so the remaining reads stay short.
         frm = ReportContext.ActiveDocument.InvoiceDetail
-        Me.txtInvoiceNo.Text = SelfHolder042.Execute(frm.txtInvoiceNo.Text)
+        Me.txtInvoiceNo.Text = SelfHolder042.Execute(frm._invoiceIdTextBox.Text)
         ' The barcode encodes the same invoice number that is printed as text. Both read the
         ' same form field.
-        ClosingHolder.Invoke(Me.barInvoiceNo, SelfHolder042.Execute(frm.txtInvoiceNo.Text))
-        Me.txtCustomerName.Text = SelfHolder042.Execute(frm.txtBuyer.Text)
+        ClosingHolder.Invoke(Me.barInvoiceNo, SelfHolder042.Execute(frm._invoiceIdTextBox.Text))
+        Me.txtCustomerName.Text = SelfHolder042.Execute(frm._customerFullNameTextBox.Text)
         ' When this check fails, the deposit is cleared explicitly so that no earlier value is
         ' printed.
-        If SlotHolder078.Execute(PloverHolder.Invoke(frm.txtDeposit), ResourceReader.ReadInt32(205204), ResourceReader.ReadInt32(205208) <> 0) Then
-            Me.txtDepositValue.Text = SelfHolder042.Execute(frm.txtDeposit.Text)
+        If SlotHolder078.Execute(PloverHolder.Invoke(frm._signMoneyTextBox), ResourceReader.ReadInt32(205204), ResourceReader.ReadInt32(205208) <> 0) Then
+            Me.txtDepositValue.Text = SelfHolder042.Execute(frm._signMoneyTextBox.Text)
         Else
             Me.txtDepositValue.Text = ""
         End If
-        Me.txtTotal.Text = "" & SelfHolder042.Execute(frm.txtTotal.Text)
-        Me.txtVATAmount.Text = "" & SelfHolder042.Execute(frm.txtVATAmount.Text)
-        Me.txtPaymentMethod.Text = "" & frm.cboPaymentMethod.Text
+        Me.txtTotal.Text = "" & SelfHolder042.Execute(frm._grandTotalTextBox.Text)
+        Me.txtVATAmount.Text = "" & SelfHolder042.Execute(frm._vatTextBox.Text)
+        Me.txtPaymentMethod.Text = "" & frm._payMethodComboBox.Text
         ' The customer address is filled only when the total passes this check. Otherwise the
         ' field keeps its designed value.
-        If SlotHolder078.Execute(PloverHolder.Invoke(frm.txtTotal), ResourceReader.ReadInt32(205212), ResourceReader.ReadInt32(205216) <> 0) Then
-            Me.txtCustomerAddress.Text = frm.txtAddress.Text
+        If SlotHolder078.Execute(PloverHolder.Invoke(frm._grandTotalTextBox), ResourceReader.ReadInt32(205212), ResourceReader.ReadInt32(205216) <> 0) Then
+            Me.txtCustomerAddress.Text = frm._addressTextBox.Text
         End If
-        Me.txtBuyerTaxCode.Text = "" & frm.txtCustomerTaxCode.Text
+        Me.txtBuyerTaxCode.Text = "" & frm._customerTaxIdTextBox.Text
         Me.txtBuyerAccount.Text = "" & frm.txtAccountNo.Text
         ' The due date goes through several conversions before it is formatted. The delivery
         ' date is formatted directly. Each uses a date format read from resources.
-        Me.txtDueDate.Text = "" & InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDueDate)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
-        Me.txtDeliveryDate.Text = "" & InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(205224), DateFormat))
-        Me.txtRemark.Text = "" & frm.txtRemark.Text
+        Me.txtDueDate.Text = "" & InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm._dateDuePicker)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
+        Me.txtDeliveryDate.Text = "" & InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpShipDate), CType(ResourceReader.ReadInt32(205224), DateFormat))
+        Me.txtRemark.Text = "" & frm._remarkTextBox.Text
         ' The barcode's visibility follows the barcode check box on the form.
-        If BoolConverter.Invoke(frm.chkBarcode) Then
+        If BoolConverter.Invoke(frm._printBarcodeCheckBox) Then
             Holder009.Invoke(Me.barInvoiceNo, ResourceReader.ReadInt32(205228) <> 0)
         Else
             Holder009.Invoke(Me.barInvoiceNo, ResourceReader.ReadInt32(205232) <> 0)
         End If
         ' The value and its label are switched together, so the label never prints without its
         ' date. The delivery date below follows the same rule.
-        If BoolConverter.Invoke(frm.chkDueDate) Then
+        If BoolConverter.Invoke(frm._dateDueCheckBox) Then
             Holder009.Invoke(Me.txtDueDate, ResourceReader.ReadInt32(205236) <> 0)
             Holder009.Invoke(Me.lblDueDate, ResourceReader.ReadInt32(205240) <> 0)
         Else
             Holder009.Invoke(Me.txtDueDate, ResourceReader.ReadInt32(205244) <> 0)
             Holder009.Invoke(Me.lblDueDate, ResourceReader.ReadInt32(205248) <> 0)
         End If
-        If BoolConverter.Invoke(frm.chkDeliveryDate) Then
+        If BoolConverter.Invoke(frm.chkShowDeliveryDate) Then
             Holder009.Invoke(Me.txtDeliveryDate, ResourceReader.ReadInt32(205252) <> 0)
             Holder009.Invoke(Me.lblDeliveryDate, ResourceReader.ReadInt32(205256) <> 0)
         Else

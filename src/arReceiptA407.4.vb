@@ -30,27 +30,27 @@ Partial Public Class arReceiptA407
             End With
         Else
             With frmInvoiceDetail
-                If .chkMostrarValores.Checked Then
+                If ._chkPrintMoney.Checked Then
                     ' CDbl raises an error when a source field is empty or not a number, so every
                     ' amount field on the form must hold parseable text whenever values are shown.
-                    txtSubtotal.Text = Format(CDbl(.txtSubtotal.Text), StringTable2.GetString(9062))
-                    txtDescuento.Text = Format(CDbl(.txtValorDescuento.Text), StringTable2.GetString(9062))
-                    lblPorcentaje.Text = StringTable2.GetString(295484) & .txtPorcentaje.Text & StringTable2.GetString(10647)
-                    txtRetencion.Text = Format(CDbl(.txtRetencion.Text), StringTable2.GetString(9062))
-                    txtOtrosDescuentos.Text = Format(CDbl(.txtOtrosValores.Text), StringTable2.GetString(9062))
+                    txtSubtotal.Text = Format(CDbl(._netTotalTextBox.Text), StringTable2.GetString(9062))
+                    txtDescuento.Text = Format(CDbl(._discountTextBox.Text), StringTable2.GetString(9062))
+                    lblPorcentaje.Text = StringTable2.GetString(295484) & ._vatRateTextBox.Text & StringTable2.GetString(10647)
+                    txtRetencion.Text = Format(CDbl(.txtWithholdingAmount.Text), StringTable2.GetString(9062))
+                    txtOtrosDescuentos.Text = Format(CDbl(.txtAdditionsValue.Text), StringTable2.GetString(9062))
 
-                    If .cmbTipoDocumento.SelectedIndex = ResourceReader.ReadInt32(208188) Then
-                        txtNeto.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text) - CDbl(txtOtrosDescuentos.Text), StringTable2.GetString(9062))
+                    If .cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(208188) Then
+                        txtNeto.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text) - CDbl(txtOtrosDescuentos.Text), StringTable2.GetString(9062))
                     Else
-                        txtNeto.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text), StringTable2.GetString(9062))
+                        txtNeto.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text), StringTable2.GetString(9062))
                     End If
 
-                    txtTotal.Text = Format(CDbl(.txtTotal.Text), StringTable2.GetString(9062))
+                    txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
                     txtTotalLetras.Text = StringDateHelpers.ConvertCharacterSet(NumeroALetras(CDbl(txtTotal.Text)))
 
-                    If .chkConcepto.Checked Then
+                    If ._chkPrintDescription.Checked Then
                         ' Removes every occurrence of the string before trimming the result.
-                        txtConcepto.Text = "" & Replace(.txtConcepto.Text, StringTable2.GetString(232), "").Trim()
+                        txtConcepto.Text = "" & Replace(.txtConcept.Text, StringTable2.GetString(232), "").Trim()
                     Else
                         txtConcepto.Text = ""
                     End If
@@ -58,7 +58,7 @@ Partial Public Class arReceiptA407
                     ' Cases 2 to 4 also copy the bank and account number. Any other index, such as
                     ' -1 with nothing selected, leaves the payment boxes and bank fields
                     ' untouched.
-                    Select Case .cmbFormaPago.SelectedIndex
+                    Select Case ._payMethodComboBox.SelectedIndex
                         Case 0
                             chkFormaPago1.Checked = ResourceReader.ReadInt32(208192) <> 0
                             chkFormaPago2.Checked = ResourceReader.ReadInt32(208196) <> 0
@@ -74,8 +74,8 @@ Partial Public Class arReceiptA407
                             chkFormaPago2.Checked = ResourceReader.ReadInt32(208228) <> 0
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208232) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208236) <> 0
-                            txtBanco.Text = .cmbBanco.Text
-                            txtNumeroCuenta.Text = .txtNumeroCuenta.Text
+                            txtBanco.Text = ._bankComboBox.Text
+                            txtNumeroCuenta.Text = .txtAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208240) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208244) <> 0
                         Case 3
@@ -83,8 +83,8 @@ Partial Public Class arReceiptA407
                             chkFormaPago2.Checked = ResourceReader.ReadInt32(208252) <> 0
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208256) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208260) <> 0
-                            txtBanco.Text = .cmbBanco.Text
-                            txtNumeroCuenta.Text = .txtNumeroCuenta.Text
+                            txtBanco.Text = ._bankComboBox.Text
+                            txtNumeroCuenta.Text = .txtAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208264) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208268) <> 0
                         Case 4
@@ -92,23 +92,23 @@ Partial Public Class arReceiptA407
                             chkFormaPago2.Checked = ResourceReader.ReadInt32(208276) <> 0
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208280) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208284) <> 0
-                            txtBanco.Text = .cmbBanco.Text
-                            txtNumeroCuenta.Text = .txtNumeroCuenta.Text
+                            txtBanco.Text = ._bankComboBox.Text
+                            txtNumeroCuenta.Text = .txtAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208288) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208292) <> 0
                     End Select
 
-                    txtObservacion.Text = .txtObservacion.Text
+                    txtObservacion.Text = ._remarkTextBox.Text
                 Else
                     ' Every amount gets the same placeholder text and the words line is cleared.
                     ' The percentage label is still built.
-                    txtSubtotal.Text = .txtTextoSinValores.Text
-                    txtDescuento.Text = .txtTextoSinValores.Text
-                    lblPorcentaje.Text = StringTable2.GetString(295484) & .txtPorcentaje.Text & StringTable2.GetString(10647)
-                    txtRetencion.Text = .txtTextoSinValores.Text
-                    txtOtrosDescuentos.Text = .txtTextoSinValores.Text
-                    txtNeto.Text = .txtTextoSinValores.Text
-                    txtTotal.Text = .txtTextoSinValores.Text
+                    txtSubtotal.Text = .txtEmptyValue.Text
+                    txtDescuento.Text = .txtEmptyValue.Text
+                    lblPorcentaje.Text = StringTable2.GetString(295484) & ._vatRateTextBox.Text & StringTable2.GetString(10647)
+                    txtRetencion.Text = .txtEmptyValue.Text
+                    txtOtrosDescuentos.Text = .txtEmptyValue.Text
+                    txtNeto.Text = .txtEmptyValue.Text
+                    txtTotal.Text = .txtEmptyValue.Text
                     txtTotalLetras.Text = ""
                 End If
 
@@ -134,8 +134,8 @@ Partial Public Class arReceiptA407
                     End If
                 End If
 
-                If frmInvoiceDetail.chkFechaVencimiento.Checked Then
-                    lblFechaVencimiento.Text = Format(frmInvoiceDetail.dtpFechaVencimiento.Value, StringTable2.GetString(22572))
+                If frmInvoiceDetail._dateDueCheckBox.Checked Then
+                    lblFechaVencimiento.Text = Format(frmInvoiceDetail._dateDuePicker.Value, StringTable2.GetString(22572))
                     lblFechaVencimiento.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(208324))
                 End If
             End With
@@ -146,7 +146,7 @@ Partial Public Class arReceiptA407
         ' Nothing into an empty string.
         lblEmpresa.Text = "" & RecordStore.Product.NombreEmpresa
 
-        Select Case frmInvoiceDetail.cmbTipoDocumento.SelectedIndex
+        Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex
             Case ResourceReader.ReadInt32(208328)
                 lblNumeroDocumento.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtNumeroDocumento.Text & StringTable2.GetString(10647)
             Case Else

@@ -32,43 +32,43 @@ Partial Public Class arReceiptA408
         Else
             rptFrmPayment = Support.ReportContext.ActiveDocument.InvoiceDetail
             ' This checkbox decides whether real amounts or the mask text are printed.
-            bCheck = Support.BoolConverter.Invoke(rptFrmPayment.chkPrintAmounts)
+            bCheck = Support.BoolConverter.Invoke(rptFrmPayment._chkPrintMoney)
             If bCheck Then
-                Support.ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtTotalAmount)), Support.StringTable2.GetString(9062)))
-                Support.ProtectedSelfHolder040.Invoke(Me.txtDiscount, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtDiscountAmount)), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment._grandTotalTextBox)), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtDiscount, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment._discountTextBox)), Support.StringTable2.GetString(9062)))
                 ' The receipt number prints in both branches, so it is never masked.
-                Support.TextSetter.Invoke(Me.lblReceiptNo, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(rptFrmPayment.txtReceiptNo), Support.StringTable2.GetString(10647)))
-                Support.ProtectedSelfHolder040.Invoke(Me.txtAdvance, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtAdvance)), Support.StringTable2.GetString(9062)))
+                Support.TextSetter.Invoke(Me.lblReceiptNo, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(rptFrmPayment._invoiceIdTextBox), Support.StringTable2.GetString(10647)))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtAdvance, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment._signMoneyTextBox)), Support.StringTable2.GetString(9062)))
                 Support.ProtectedSelfHolder040.Invoke(Me.txtDeduction, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtOtherDeduction)), Support.StringTable2.GetString(9062)))
                 ' Receipt type decides whether other deductions lower the balance.
-                bCheck = Support.ReceiptHolder.Invoke(rptFrmPayment.cboReceiptType) = Support.ResourceReader.ReadInt32(211436)
+                bCheck = Support.ReceiptHolder.Invoke(rptFrmPayment.cmbInvoiceType) = Support.ResourceReader.ReadInt32(211436)
                 If bCheck Then
-                    Support.ProtectedSelfHolder040.Invoke(Me.txtBalance, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtTotalAmount)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtDiscount)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtAdvance)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtDeduction)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(Me.txtBalance, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment._grandTotalTextBox)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtDiscount)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtAdvance)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtDeduction)), Support.StringTable2.GetString(9062)))
                 Else
                     ' For other receipt types the deduction is not subtracted, so the same example
                     ' gives 750.
-                    Support.ProtectedSelfHolder040.Invoke(Me.txtBalance, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtTotalAmount)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtDiscount)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtAdvance)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(Me.txtBalance, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment._grandTotalTextBox)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtDiscount)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtAdvance)), Support.StringTable2.GetString(9062)))
                 End If
-                Support.ProtectedSelfHolder040.Invoke(Me.txtAmountReceived, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtAmountReceived)), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtAmountReceived, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtAmountPaid)), Support.StringTable2.GetString(9062)))
                 Support.ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Execute(Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtAmountReceived)))))
             Else
-                Support.ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, Support.Holder045.Invoke(rptFrmPayment.txtMaskText))
-                Support.ProtectedSelfHolder040.Invoke(Me.txtDiscount, Support.Holder045.Invoke(rptFrmPayment.txtMaskText))
-                Support.TextSetter.Invoke(Me.lblReceiptNo, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(rptFrmPayment.txtReceiptNo), Support.StringTable2.GetString(10647)))
-                Support.ProtectedSelfHolder040.Invoke(Me.txtAdvance, Support.Holder045.Invoke(rptFrmPayment.txtMaskText))
-                Support.ProtectedSelfHolder040.Invoke(Me.txtDeduction, Support.Holder045.Invoke(rptFrmPayment.txtMaskText))
-                Support.ProtectedSelfHolder040.Invoke(Me.txtBalance, Support.Holder045.Invoke(rptFrmPayment.txtMaskText))
-                Support.ProtectedSelfHolder040.Invoke(Me.txtAmountReceived, Support.Holder045.Invoke(rptFrmPayment.txtMaskText))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, Support.Holder045.Invoke(rptFrmPayment.txtEmptyValue))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtDiscount, Support.Holder045.Invoke(rptFrmPayment.txtEmptyValue))
+                Support.TextSetter.Invoke(Me.lblReceiptNo, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(rptFrmPayment._invoiceIdTextBox), Support.StringTable2.GetString(10647)))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtAdvance, Support.Holder045.Invoke(rptFrmPayment.txtEmptyValue))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtDeduction, Support.Holder045.Invoke(rptFrmPayment.txtEmptyValue))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtBalance, Support.Holder045.Invoke(rptFrmPayment.txtEmptyValue))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtAmountReceived, Support.Holder045.Invoke(rptFrmPayment.txtEmptyValue))
                 ' Words are blanked rather than masked, so a hidden amount is not revealed in
                 ' words.
                 Support.ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, "")
             End If
 
-            bCheck = Support.BoolConverter.Invoke(rptFrmPayment.chkByCheque)
+            bCheck = Support.BoolConverter.Invoke(rptFrmPayment.chkCheque)
             If bCheck Then
                 ' The cheque number prints only for cheque payments; otherwise it is cleared below
                 ' so no earlier value stays on the receipt.
-                Support.ProtectedSelfHolder040.Invoke(Me.txtChequeNo, Support.DayHolder.Execute("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Execute(Support.Holder045.Invoke(rptFrmPayment.txtChequeNo), Support.StringTable2.GetString(232), ""))))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtChequeNo, Support.DayHolder.Execute("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Execute(Support.Holder045.Invoke(rptFrmPayment._bankRefTextBox), Support.StringTable2.GetString(232), ""))))
             Else
                 Support.ProtectedSelfHolder040.Invoke(Me.txtChequeNo, "")
             End If
@@ -111,15 +111,15 @@ Partial Public Class arReceiptA408
         Support.TextSetter.Invoke(Me.lblCompanyName, Support.DayHolder.Execute("", Support.RecordStore.Defaults.CompanyName))
         ' Receipt type is read again from the current form, so this part also runs when the
         ' amounts were blanked.
-        ARDetailFuncID = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
+        ARDetailFuncID = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
         bResult = ARDetailFuncID = Support.ResourceReader.ReadInt32(211472)
         If bResult Then
-            Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName), Support.StringTable2.GetString(10647)))
+            Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox), Support.StringTable2.GetString(10647)))
         Else
-            Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName), Support.StringTable2.GetString(10647)))
+            Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox), Support.StringTable2.GetString(10647)))
         End If
         Support.ProtectedSelfHolder040.Invoke(Me.txtRemarks, Support.DayHolder.Execute("", Support.SelfHolder042.Execute(Support.RecordStore.Defaults.ReceiptRemarks)))
-        Support.TextSetter.Invoke(Me.lblCustomerName, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(326240), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName), Support.StringTable2.GetString(10647)))
+        Support.TextSetter.Invoke(Me.lblCustomerName, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(326240), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox), Support.StringTable2.GetString(10647)))
 
     End Sub
 

@@ -20,7 +20,7 @@ Partial Public Class arReceiptA408
         If condition Then
             ' The case index is the document type minus a stored offset. An index outside 0 to
             ' 8 matches no case, so both labels keep whatever text they already had.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(211480)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(211480)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(lblSubTitle, StringTable2.GetString(324327))
@@ -52,7 +52,7 @@ Partial Public Class arReceiptA408
             ' This branch uses its own stored offset and never writes lblSubTitle. Cases 0, 1
             ' and 5 use fixed strings; every other case takes the title typed on the invoice
             ' screen.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(211500)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(211500)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
@@ -75,18 +75,18 @@ Partial Public Class arReceiptA408
         End If
 
         ' There is no else, so when the test fails lblReference keeps its prior state.
-        condition = (SlotHolder106.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReference), "", ResourceReader.ReadInt32(211504) <> 0) = ResourceReader.ReadInt32(211508))
+        condition = (SlotHolder106.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox), "", ResourceReader.ReadInt32(211504) <> 0) = ResourceReader.ReadInt32(211508))
         If condition Then Holder009.Invoke(lblReference, ResourceReader.ReadInt32(211512) <> 0)
 
         ' The customer name takes priority; the account name is tried only when this whole
         ' test fails. And evaluates both operands, so every call in this test runs even when
         ' the first comparison is already false.
-        condition = (_lookupKey = ResourceReader.ReadInt32(211516)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName)), "", ResourceReader.ReadInt32(211520) <> 0) = ResourceReader.ReadInt32(211524), 1, 0) = ResourceReader.ReadInt32(211528))
+        condition = (_lookupKey = ResourceReader.ReadInt32(211516)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox)), "", ResourceReader.ReadInt32(211520) <> 0) = ResourceReader.ReadInt32(211524), 1, 0) = ResourceReader.ReadInt32(211528))
         If condition Then
-            TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName))
+            TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox))
         Else
-            condition = (If(_lookupKey = ResourceReader.ReadInt32(211532), 1, 0) = ResourceReader.ReadInt32(211536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtAccountName)), "", ResourceReader.ReadInt32(211540) <> 0) = ResourceReader.ReadInt32(211544), 1, 0) = ResourceReader.ReadInt32(211548))
-            If condition Then TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtAccountName))
+            condition = (If(_lookupKey = ResourceReader.ReadInt32(211532), 1, 0) = ResourceReader.ReadInt32(211536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox)), "", ResourceReader.ReadInt32(211540) <> 0) = ResourceReader.ReadInt32(211544), 1, 0) = ResourceReader.ReadInt32(211548))
+            If condition Then TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox))
         End If
 
         ' The same DayHolder.Run call is repeated when the image is loaded, so the checked
@@ -94,7 +94,7 @@ Partial Public Class arReceiptA408
         condition = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim condition2 As Boolean
         If condition Then
-            condition2 = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            condition2 = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             ' Only this path loads the product logo. It is also the only path that skips the
             ' four InstanceHolder126 calls made on the company, address, contact and legal
             ' boxes.
@@ -267,37 +267,37 @@ Partial Public Class arReceiptA408
 
         ' Every client, payment, date and note field below reads from this one form reference.
         detailForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))
+        ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Run(Holder045.Invoke(detailForm._customerNameTextBox)))
         ' The same client name goes to both the text box and lblClientName.
-        ClosingHolder.Invoke(lblClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))
-        ProtectedSelfHolder040.Invoke(txtReferenceNumber, SelfHolder042.Run(Holder045.Invoke(detailForm.txtReference)))
+        ClosingHolder.Invoke(lblClientName, SelfHolder042.Run(Holder045.Invoke(detailForm._customerNameTextBox)))
+        ProtectedSelfHolder040.Invoke(txtReferenceNumber, SelfHolder042.Run(Holder045.Invoke(detailForm._referenceDocTextBox)))
         ' The else writes an empty string, so the payment box is set on every pass instead of
         ' keeping an earlier value.
-        condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm.cboPaymentMode), ResourceReader.ReadInt32(212004), ResourceReader.ReadInt32(212008) <> 0)
+        condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm._payMethodComboBox), ResourceReader.ReadInt32(212004), ResourceReader.ReadInt32(212008) <> 0)
         If condition2 Then
-            ProtectedSelfHolder040.Invoke(txtPaymentMode, SelfHolder042.Run(Holder045.Invoke(detailForm.cboPaymentMode)))
+            ProtectedSelfHolder040.Invoke(txtPaymentMode, SelfHolder042.Run(Holder045.Invoke(detailForm._payMethodComboBox)))
         Else
             ProtectedSelfHolder040.Invoke(txtPaymentMode, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientAddress))))
-        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientCity))))
-        ProtectedSelfHolder040.Invoke(txtClientPhone, DayHolder.Run("", Holder045.Invoke(detailForm.txtPhone)))
+        ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm._customerAddressTextBox))))
+        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm._customerAmphurTextBox))))
+        ProtectedSelfHolder040.Invoke(txtClientPhone, DayHolder.Run("", Holder045.Invoke(detailForm._telephoneTextBox)))
         ' The test reads txtClientAddress but the value copied is txtAddress. With no else,
         ' txtDeliveryAddress keeps its earlier text whenever the test fails.
-        condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm.txtClientAddress), ResourceReader.ReadInt32(212012), ResourceReader.ReadInt32(212016) <> 0)
-        If condition2 Then ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm.txtAddress))
-        ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Run("", Holder045.Invoke(detailForm.txtTaxId)))
+        condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm._customerAddressTextBox), ResourceReader.ReadInt32(212012), ResourceReader.ReadInt32(212016) <> 0)
+        If condition2 Then ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm._addressTextBox))
+        ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Run("", Holder045.Invoke(detailForm._customerTaxIdTextBox)))
         ProtectedSelfHolder040.Invoke(txtClientRegistration, DayHolder.Run("", Holder045.Invoke(detailForm.txtRegistration)))
         ' The due date passes through GuaranteeHolder, SelfHolder042 and InstanceHolder070
         ' before formatting, while the delivery date is formatted straight from its picker.
         ' Each format is a stored number cast to DateFormat.
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder070.Run(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(detailForm.dtpDueDate)))), CType(ResourceReader.ReadInt32(212020), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(detailForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(212024), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Run("", Holder045.Invoke(detailForm.txtNotes)))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder070.Run(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(detailForm._dateDuePicker)))), CType(ResourceReader.ReadInt32(212020), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(detailForm.dtpShipDate), CType(ResourceReader.ReadInt32(212024), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Run("", Holder045.Invoke(detailForm._remarkTextBox)))
 
         ' Each option below writes a stored boolean in both branches, so the control state is
         ' set on every pass rather than carried over.
-        condition2 = BoolConverter.Invoke(detailForm.chkShowClientName)
+        condition2 = BoolConverter.Invoke(detailForm.chkShowCustomer)
         If condition2 Then
             Holder009.Invoke(lblClientName, ResourceReader.ReadInt32(212028) <> 0)
         Else
@@ -306,7 +306,7 @@ Partial Public Class arReceiptA408
 
         ' The due date text and its label are always set together; the delivery date pair
         ' below follows the same rule.
-        condition2 = BoolConverter.Invoke(detailForm.chkShowDueDate)
+        condition2 = BoolConverter.Invoke(detailForm._dateDueCheckBox)
         If condition2 Then
             Holder009.Invoke(txtDueDate, ResourceReader.ReadInt32(212036) <> 0)
             Holder009.Invoke(lblDueDate, ResourceReader.ReadInt32(212040) <> 0)

@@ -34,41 +34,41 @@ Partial Public Class arReceiptA409
             oForm = Support.ReportContext.ActiveDocument.InvoiceDetail
             ' Only an issued invoice prints real amounts. Otherwise the amount fields take the
             ' form's blank placeholder text.
-            bFlag = Support.BoolConverter.Invoke(oForm.IsIssued)
+            bFlag = Support.BoolConverter.Invoke(oForm._paidStatusCheckBox)
             If bFlag Then
-                Support.ProtectedSelfHolder040.Invoke(txtTotal, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtTotal)), Support.StringTable2.GetString(9062)))
-                Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtDiscountValue)), Support.StringTable2.GetString(9062)))
-                Support.TextSetter.Invoke(lblCustomer, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(oForm.txtCustomerName), Support.StringTable2.GetString(10647)))
+                Support.ProtectedSelfHolder040.Invoke(txtTotal, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm._grandTotalTextBox)), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm._discountTextBox)), Support.StringTable2.GetString(9062)))
+                Support.TextSetter.Invoke(lblCustomer, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(oForm._customerNameTextBox), Support.StringTable2.GetString(10647)))
                 ' The net lines below read discount and taxes back from these report fields, not
                 ' from the form. These lines must therefore run first, and a change to their
                 ' format also changes the input used for the net.
-                Support.ProtectedSelfHolder040.Invoke(txtTax1, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtTax1)), Support.StringTable2.GetString(9062)))
-                Support.ProtectedSelfHolder040.Invoke(txtTax2, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtTax2Value)), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Invoke(txtTax1, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm._vatTextBox)), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Invoke(txtTax2, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtOtherTaxAmount)), Support.StringTable2.GetString(9062)))
                 ' The document type decides whether the second tax is subtracted from the net.
-                bFlag = Support.ReceiptHolder.Invoke(oForm.cboDocumentType) = Support.ConstantTable.ReadInt32(215424)
+                bFlag = Support.ReceiptHolder.Invoke(oForm.cmbInvoiceType) = Support.ConstantTable.ReadInt32(215424)
                 If bFlag Then
                     ' For example, with total 100, discount 10, tax1 5 and tax2 3, the net is 82.
-                    Support.ProtectedSelfHolder040.Invoke(txtNet, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtTotal)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtTax1)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtTax2)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(txtNet, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm._grandTotalTextBox)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtTax1)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtTax2)), Support.StringTable2.GetString(9062)))
                 Else
                     ' With the same numbers the net is 85 here, because the second tax is left in.
-                    Support.ProtectedSelfHolder040.Invoke(txtNet, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtTotal)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtTax1)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(txtNet, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm._grandTotalTextBox)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtTax1)), Support.StringTable2.GetString(9062)))
                 End If
-                Support.ProtectedSelfHolder040.Invoke(txtAmount, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtAmount)), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Invoke(txtAmount, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm._grandTotalTextBox)), Support.StringTable2.GetString(9062)))
                 ' The words are built from the formatted amount text just written above, so this
                 ' line must follow the amount line.
                 Support.ProtectedSelfHolder040.Invoke(txtAmountInWords, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Apply(Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtAmount)))))
-                bFlag = Support.BoolConverter.Invoke(oForm.chkShowRemarks)
+                bFlag = Support.BoolConverter.Invoke(oForm._printRemarkCheckBox)
                 If bFlag Then
                     ' The remarks text is passed through a substitution on a table string before
                     ' it is printed.
-                    Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Apply("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Apply(Support.Holder045.Invoke(oForm.txtRemarks), Support.StringTable2.GetString(232), ""))))
+                    Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Apply("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Apply(Support.Holder045.Invoke(oForm._remarkTextBox), Support.StringTable2.GetString(232), ""))))
                 Else
                     Support.ProtectedSelfHolder040.Invoke(txtRemarks, "")
                 End If
                 ' Each case sets all four method markers, so no marker keeps a state from a
                 ' previous render. A value outside 0 to 4 leaves the markers and bank fields as
                 ' they are.
-                Select Case Support.ReceiptHolder.Invoke(oForm.cboPaymentMethod)
+                Select Case Support.ReceiptHolder.Invoke(oForm._payMethodComboBox)
                     Case 0
                         Support.SlotHolder053.Invoke(shpMethod1, Support.ConstantTable.ReadInt32(215428) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod2, Support.ConstantTable.ReadInt32(215432) <> 0)
@@ -86,8 +86,8 @@ Partial Public Class arReceiptA409
                         Support.SlotHolder053.Invoke(shpMethod4, Support.ConstantTable.ReadInt32(215472) <> 0)
                         ' Cases 2 to 4 also copy the bank and account and set the visibility of
                         ' their labels. Cases 0 and 1 leave those fields untouched.
-                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm.cboBank))
-                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccount))
+                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm._bankComboBox))
+                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccountNo))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215476) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215480) <> 0)
                     Case 3
@@ -95,8 +95,8 @@ Partial Public Class arReceiptA409
                         Support.SlotHolder053.Invoke(shpMethod2, Support.ConstantTable.ReadInt32(215488) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod3, Support.ConstantTable.ReadInt32(215492) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod4, Support.ConstantTable.ReadInt32(215496) <> 0)
-                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm.cboBank))
-                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccount))
+                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm._bankComboBox))
+                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccountNo))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215500) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215504) <> 0)
                     Case 4
@@ -104,23 +104,23 @@ Partial Public Class arReceiptA409
                         Support.SlotHolder053.Invoke(shpMethod2, Support.ConstantTable.ReadInt32(215512) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod3, Support.ConstantTable.ReadInt32(215516) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod4, Support.ConstantTable.ReadInt32(215520) <> 0)
-                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm.cboBank))
-                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccount))
+                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm._bankComboBox))
+                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccountNo))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215524) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215528) <> 0)
                 End Select
-                Support.ProtectedSelfHolder040.Invoke(txtDate, Support.Holder045.Invoke(oForm.txtDate))
+                Support.ProtectedSelfHolder040.Invoke(txtDate, Support.Holder045.Invoke(oForm._dateInvoicePicker))
             Else
                 ' Uses the form's blank text instead of empty strings, so the unissued layout
                 ' shows that placeholder in every amount box. The amount in words is still
                 ' cleared.
-                Support.ProtectedSelfHolder040.Invoke(txtTotal, Support.Holder045.Invoke(oForm.txtBlank))
-                Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.Holder045.Invoke(oForm.txtBlank))
-                Support.TextSetter.Invoke(lblCustomer, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(oForm.txtCustomerName), Support.StringTable2.GetString(10647)))
-                Support.ProtectedSelfHolder040.Invoke(txtTax1, Support.Holder045.Invoke(oForm.txtBlank))
-                Support.ProtectedSelfHolder040.Invoke(txtTax2, Support.Holder045.Invoke(oForm.txtBlank))
-                Support.ProtectedSelfHolder040.Invoke(txtNet, Support.Holder045.Invoke(oForm.txtBlank))
-                Support.ProtectedSelfHolder040.Invoke(txtAmount, Support.Holder045.Invoke(oForm.txtBlank))
+                Support.ProtectedSelfHolder040.Invoke(txtTotal, Support.Holder045.Invoke(oForm.txtEmptyValue))
+                Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.Holder045.Invoke(oForm.txtEmptyValue))
+                Support.TextSetter.Invoke(lblCustomer, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(oForm._customerNameTextBox), Support.StringTable2.GetString(10647)))
+                Support.ProtectedSelfHolder040.Invoke(txtTax1, Support.Holder045.Invoke(oForm.txtEmptyValue))
+                Support.ProtectedSelfHolder040.Invoke(txtTax2, Support.Holder045.Invoke(oForm.txtEmptyValue))
+                Support.ProtectedSelfHolder040.Invoke(txtNet, Support.Holder045.Invoke(oForm.txtEmptyValue))
+                Support.ProtectedSelfHolder040.Invoke(txtAmount, Support.Holder045.Invoke(oForm.txtEmptyValue))
                 Support.ProtectedSelfHolder040.Invoke(txtAmountInWords, "")
             End If
             bFlag = Support.RecordStore.Defaults.ShowLogo
@@ -164,13 +164,13 @@ Partial Public Class arReceiptA409
             Support.Holder0452.Invoke(lblBalance, Support.SharedHolder015.Apply(Support.StringTable2.GetString(295511), Support.ConstantTable.ReadSingle(215564)))
         End If
         Support.TextSetter.Invoke(lblCompanyName, Support.DayHolder.Apply("", Support.RecordStore.Defaults.CompanyName))
-        nDocumentType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType)
+        nDocumentType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
         ' The document type selects which table prefix goes before the document number.
         bCheck = nDocumentType = Support.ConstantTable.ReadInt32(215568)
         If bCheck Then
-            Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtDocumentNo), Support.StringTable2.GetString(10647)))
+            Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), Support.StringTable2.GetString(10647)))
         Else
-            Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtDocumentNo), Support.StringTable2.GetString(10647)))
+            Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), Support.StringTable2.GetString(10647)))
         End If
         Support.ProtectedSelfHolder040.Invoke(txtFooter1, Support.DayHolder.Apply("", Support.SelfHolder042.Apply(Support.RecordStore.Defaults.FooterLine1)))
         ' When the second footer line fails the empty-string comparison, the first footer line is

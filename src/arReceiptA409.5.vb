@@ -13,8 +13,8 @@ Partial Public Class arReceiptA409
         ' The checkbox is turned into 1 or 0 and compared with a stored integer, so only a
         ' stored 0 or 1 can ever match. Each branch subtracts its own stored offset from
         ' SelectedIndex. A result outside 0 to 8 leaves the caption as it was.
-        If If(frmInvoiceDetail.RadioReceipt.Checked, 1, 0) = ResourceReader.ReadInt32(215584) Then
-            Select Case frmInvoiceDetail.ComboAccountGroup.SelectedIndex - ResourceReader.ReadInt32(215588)
+        If If(frmInvoiceDetail._headerBillOneCheckBox.Checked, 1, 0) = ResourceReader.ReadInt32(215584) Then
+            Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex - ResourceReader.ReadInt32(215588)
                 Case 0
                     LabelReceiptPayment.Text = StringTable2.GetString(325544)
                 Case 1
@@ -37,7 +37,7 @@ Partial Public Class arReceiptA409
         Else
             ' Cases 3, 4, 6, 7 and 8 use the trimmed account name typed on the form instead of
             ' a fixed caption.
-            Select Case frmInvoiceDetail.ComboAccountGroup.SelectedIndex - ResourceReader.ReadInt32(215592)
+            Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex - ResourceReader.ReadInt32(215592)
                 Case 0
                     LabelReceiptPayment.Text = StringTable2.GetString(325544)
                 Case 1
@@ -61,22 +61,22 @@ Partial Public Class arReceiptA409
 
         ' Visibility is set only when the remark is empty. With a remark, the title keeps its
         ' current visibility.
-        If frmInvoiceDetail.TextRemark.Text = "" Then
+        If frmInvoiceDetail._remarkTextBox.Text = "" Then
             LabelNoteTitle.Visible = ResourceReader.ReadInt32(215604) <> 0
         End If
 
         ' VB And does not short-circuit, so both sides are always evaluated. When neither
         ' branch matches, LabelReceiptFrom keeps its previous text. The test trims the field,
         ' but the untrimmed text is copied.
-        If _parityState = ResourceReader.ReadInt32(215608) And If(frmInvoiceDetail.TextReceivedFrom.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215620) Then
-            LabelReceiptFrom.Text = frmInvoiceDetail.TextReceivedFrom.Text
-        ElseIf If(_parityState = ResourceReader.ReadInt32(215624), 1, 0) = ResourceReader.ReadInt32(215628) And If(frmInvoiceDetail.TextPaidTo.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215640) Then
-            LabelReceiptFrom.Text = frmInvoiceDetail.TextPaidTo.Text
+        If _parityState = ResourceReader.ReadInt32(215608) And If(frmInvoiceDetail._customerNameTextBox.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215620) Then
+            LabelReceiptFrom.Text = frmInvoiceDetail._customerNameTextBox.Text
+        ElseIf If(_parityState = ResourceReader.ReadInt32(215624), 1, 0) = ResourceReader.ReadInt32(215628) And If(frmInvoiceDetail._customerFullNameTextBox.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215640) Then
+            LabelReceiptFrom.Text = frmInvoiceDetail._customerFullNameTextBox.Text
         End If
 
         '//============ Set Logo =============
         If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-            If frmInvoiceDetail.CheckShowLogo.Checked Then
+            If frmInvoiceDetail._showLogoCheckBox.Checked Then
                 ' Image.FromFile keeps the file locked while the image is alive. It also
                 ' throws if the file is not a readable image, so the existence check alone
                 ' does not guarantee success.
@@ -185,42 +185,42 @@ Partial Public Class arReceiptA409
 
         '//============ Set Document Detail =============
         With frmInvoiceDetail
-            TextDocumentNo.Text = Trim(.TextDocumentNo.Text)
+            TextDocumentNo.Text = Trim(._invoiceIdTextBox.Text)
             ' The barcode uses the same trimmed document number as the text, so both show the
             ' same value.
-            BarcodeDocumentNo.Text = Trim(.TextDocumentNo.Text)
-            TextNote.Text = Trim(.TextRemark.Text)
+            BarcodeDocumentNo.Text = Trim(._invoiceIdTextBox.Text)
+            TextNote.Text = Trim(._remarkTextBox.Text)
             ' A failing check clears the name explicitly so no earlier value remains.
-            If SlotHolder078.Call(PloverHolder.Invoke(.LookUpCustomer), ResourceReader.ReadInt32(216096), ResourceReader.ReadInt32(216100) <> 0) Then
-                TextCustomerName.Text = Trim(.LookUpCustomer.Text)
+            If SlotHolder078.Call(PloverHolder.Invoke(._customerNameTextBox), ResourceReader.ReadInt32(216096), ResourceReader.ReadInt32(216100) <> 0) Then
+                TextCustomerName.Text = Trim(._customerNameTextBox.Text)
             Else
                 TextCustomerName.Text = ""
             End If
-            CustomerCode.Text = "" & Trim(.CustomerCode.Text)
-            TextContact.Text = "" & Trim(.TextContact.Text)
-            TextDescription.Text = "" & .TextDetail.Text
+            CustomerCode.Text = "" & Trim(._customerIdTextBox.Text)
+            TextContact.Text = "" & Trim(.txtAttention.Text)
+            TextDescription.Text = "" & ._remarkTextBox.Text
             ' Unlike the customer name, the address is not cleared when this check fails, so
             ' it keeps any previous text.
-            If SlotHolder078.Call(PloverHolder.Invoke(.CustomerCode), ResourceReader.ReadInt32(216104), ResourceReader.ReadInt32(216108) <> 0) Then
-                TextCustomerAddress.Text = .TextAddress.Text
+            If SlotHolder078.Call(PloverHolder.Invoke(._customerIdTextBox), ResourceReader.ReadInt32(216104), ResourceReader.ReadInt32(216108) <> 0) Then
+                TextCustomerAddress.Text = ._addressTextBox.Text
             End If
-            TextAmount.Text = "" & .TextTotal.Text
-            TextAmountText.Text = "" & .TextTotalText.Text
+            TextAmount.Text = "" & ._grandTotalTextBox.Text
+            TextAmountText.Text = "" & .txtAmountInWords.Text
             ' Trim returns a String, which is converted to Date implicitly. That conversion
             ' follows the current culture and throws when the text is not a date.
-            TextChequeDate.Text = "" & FormatDateTime(Trim(InstanceHolder115.Invoke(.DateCheque)), CType(ResourceReader.ReadInt32(216112), DateFormat))
-            TextDueDate.Text = "" & FormatDateTime(InstanceHolder115.Invoke(.DateDue), CType(ResourceReader.ReadInt32(216116), DateFormat))
-            TextBank.Text = "" & .TextBank.Text
+            TextChequeDate.Text = "" & FormatDateTime(Trim(InstanceHolder115.Invoke(._datePaidPicker)), CType(ResourceReader.ReadInt32(216112), DateFormat))
+            TextDueDate.Text = "" & FormatDateTime(InstanceHolder115.Invoke(._dateDuePicker), CType(ResourceReader.ReadInt32(216116), DateFormat))
+            TextBank.Text = "" & ._bankComboBox.Text
 
             ' In every visibility assignment below, the stored integer decides: nonzero shows
             ' the field, zero hides it.
-            If .CheckShowBarcode.Checked Then
+            If ._printBarcodeCheckBox.Checked Then
                 BarcodeDocumentNo.Visible = ResourceReader.ReadInt32(216120) <> 0
             Else
                 BarcodeDocumentNo.Visible = ResourceReader.ReadInt32(216124) <> 0
             End If
 
-            If .CheckCheque.Checked Then
+            If .chkCheque.Checked Then
                 TextChequeDate.Visible = ResourceReader.ReadInt32(216128) <> 0
                 LabelChequeDate.Visible = ResourceReader.ReadInt32(216132) <> 0
             Else
@@ -228,7 +228,7 @@ Partial Public Class arReceiptA409
                 LabelChequeDate.Visible = ResourceReader.ReadInt32(216140) <> 0
             End If
 
-            If .CheckDueDate.Checked Then
+            If ._dateDueCheckBox.Checked Then
                 TextDueDate.Visible = ResourceReader.ReadInt32(216144) <> 0
                 LabelDueDate.Visible = ResourceReader.ReadInt32(216148) <> 0
             Else

@@ -24,7 +24,7 @@ Partial Public Class arReceiptA410
 
             ' There is no Case Else. A rate index outside 0 to 8 after the offset leaves
             ' TextBox243 with whatever text it already held.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboRateID) - ResourceReader.ReadInt32(219836)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail._taxTypeComboBox) - ResourceReader.ReadInt32(219836)
                 Case 0
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325544))
                 Case 1
@@ -49,7 +49,7 @@ Partial Public Class arReceiptA410
             ' This uses the same index range as the first table. Cases 3, 4, 6, 7 and 8 show the
             ' currency name from the invoice form instead of a fixed caption, while 0, 1, 2 and 5
             ' share the fixed captions.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboRateID) - ResourceReader.ReadInt32(219840)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail._taxTypeComboBox) - ResourceReader.ReadInt32(219840)
                 Case 0
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325544))
                 Case 1
@@ -57,33 +57,33 @@ Partial Public Class arReceiptA410
                 Case 2
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325644))
                 Case 3
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
                 Case 4
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
                 Case 5
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325741))
                 Case 6
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
                 Case 7
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
                 Case 8
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.lblCurrencyName)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
             End Select
         End If
 
-        condition = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtReference), "", ResourceReader.ReadInt32(219844) <> 0) = ResourceReader.ReadInt32(219848)
+        condition = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox), "", ResourceReader.ReadInt32(219844) <> 0) = ResourceReader.ReadInt32(219848)
         ' Visibility changes only when the reference test holds; otherwise lblReference keeps its
         ' current state.
         If condition Then Holder009.Apply(lblReference, ResourceReader.ReadInt32(219852) <> 0)
 
         ' The primary bank code is used only for the matching record index. The alternate code is
         ' tried only when this test fails, and if both fail LblCodeBanque keeps its earlier text.
-        condition = (_recordIndex = ResourceReader.ReadInt32(219856)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBankCode)), "", ResourceReader.ReadInt32(219860) <> 0) = ResourceReader.ReadInt32(219864), 1, 0) = ResourceReader.ReadInt32(219868))
+        condition = (_recordIndex = ResourceReader.ReadInt32(219856)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._bankBranchTextBox)), "", ResourceReader.ReadInt32(219860) <> 0) = ResourceReader.ReadInt32(219864), 1, 0) = ResourceReader.ReadInt32(219868))
         If condition Then
-            TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBankCode))
+            TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._bankBranchTextBox))
         Else
-            condition = (If(_recordIndex = ResourceReader.ReadInt32(219872), 1, 0) = ResourceReader.ReadInt32(219876)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBankCodeAlt)), "", ResourceReader.ReadInt32(219880) <> 0) = ResourceReader.ReadInt32(219884), 1, 0) = ResourceReader.ReadInt32(219888))
-            If condition Then TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBankCodeAlt))
+            condition = (If(_recordIndex = ResourceReader.ReadInt32(219872), 1, 0) = ResourceReader.ReadInt32(219876)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._bankRefTextBox)), "", ResourceReader.ReadInt32(219880) <> 0) = ResourceReader.ReadInt32(219884), 1, 0) = ResourceReader.ReadInt32(219888))
+            If condition Then TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._bankRefTextBox))
         End If
 
         ' When this test fails, the logo checkbox is not consulted. The second logo name is tried,
@@ -91,7 +91,7 @@ Partial Public Class arReceiptA410
         condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName))
         Dim flag As Boolean
         If condition Then
-            flag = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            flag = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If flag Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(219892) <> 0)
@@ -259,37 +259,37 @@ Partial Public Class arReceiptA410
         ' The form is read once here, so every client, amount and date field below comes from the
         ' same instance.
         invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
+        ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
         ' The copy field gets the same client text through a different setter. Its visibility is
         ' decided later by chkShowClientCopy, so its text is set even when it ends up hidden.
-        ClosingHolder.Apply(txtClientCopy, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
-        ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtReference)))
+        ClosingHolder.Apply(txtClientCopy, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
+        ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._referenceDocTextBox)))
 
         ' The field is cleared explicitly when the test fails, so no earlier client address stays
         ' on the line.
-        flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm.txtClientAddress), ResourceReader.ReadInt32(220344), ResourceReader.ReadInt32(220348) <> 0)
+        flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm._customerAddressTextBox), ResourceReader.ReadInt32(220344), ResourceReader.ReadInt32(220348) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Apply(txtClientAddress, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClientAddress)))
+            ProtectedSelfHolder040.Apply(txtClientAddress, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerAddressTextBox)))
         Else
             ProtectedSelfHolder040.Apply(txtClientAddress, "")
         End If
 
-        ProtectedSelfHolder040.Apply(txtCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtCity))))
-        ProtectedSelfHolder040.Apply(txtPhone, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtPhone))))
-        ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtVat)))
+        ProtectedSelfHolder040.Apply(txtCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerAmphurTextBox))))
+        ProtectedSelfHolder040.Apply(txtPhone, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm._telephoneTextBox))))
+        ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", Holder045.Apply(invoiceForm._vatTextBox)))
 
         ' The test is on the client city, but the text comes from the address box. When the test
         ' fails, txtAddressDetail is not cleared.
-        flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm.txtCity), ResourceReader.ReadInt32(220352), ResourceReader.ReadInt32(220356) <> 0)
-        If flag Then ProtectedSelfHolder040.Apply(txtAddressDetail, Holder045.Apply(invoiceForm.txtAddress))
+        flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm._customerAmphurTextBox), ResourceReader.ReadInt32(220352), ResourceReader.ReadInt32(220356) <> 0)
+        If flag Then ProtectedSelfHolder040.Apply(txtAddressDetail, Holder045.Apply(invoiceForm._addressTextBox))
 
-        ProtectedSelfHolder040.Apply(txtAmount, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTotal)))
-        ProtectedSelfHolder040.Apply(txtAmountInWords, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTotalInWords)))
+        ProtectedSelfHolder040.Apply(txtAmount, DayHolder.Invoke("", Holder045.Apply(invoiceForm._grandTotalTextBox)))
+        ProtectedSelfHolder040.Apply(txtAmountInWords, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtAmountInWords)))
         ' The issue date passes through extra conversions before formatting, while the due date is
         ' formatted directly. Each uses its own DateFormat value.
-        ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDate)))), CType(ResourceReader.ReadInt32(220360), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate), CType(ResourceReader.ReadInt32(220364), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtNotes)))
+        ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(220360), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm._dateDuePicker), CType(ResourceReader.ReadInt32(220364), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(invoiceForm._remarkTextBox)))
 
         flag = BoolConverter.Apply(invoiceForm.chkShowClientCopy)
         If flag Then
@@ -300,7 +300,7 @@ Partial Public Class arReceiptA410
 
         ' For each date, the value box and its label are switched in the same branch, each from
         ' its own resource slot.
-        flag = BoolConverter.Apply(invoiceForm.chkShowDate)
+        flag = BoolConverter.Apply(invoiceForm._dateInvoiceCheckBox)
         If flag Then
             Holder009.Apply(txtDate, ResourceReader.ReadInt32(220376) <> 0)
             Holder009.Apply(lblDate, ResourceReader.ReadInt32(220380) <> 0)
@@ -309,7 +309,7 @@ Partial Public Class arReceiptA410
             Holder009.Apply(lblDate, ResourceReader.ReadInt32(220388) <> 0)
         End If
 
-        flag = BoolConverter.Apply(invoiceForm.chkShowDueDate)
+        flag = BoolConverter.Apply(invoiceForm._dateDueCheckBox)
         If flag Then
             Holder009.Apply(txtDueDate, ResourceReader.ReadInt32(220392) <> 0)
             Holder009.Apply(lblDueDate, ResourceReader.ReadInt32(220396) <> 0)
