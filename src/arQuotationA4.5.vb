@@ -23,7 +23,7 @@ Partial Public Class arQuotationA4
         If outerCheck Then
             ' chkShowLogo is read only when the logo-file test passed. Otherwise the form's choice
             ' is not consulted and the fallback branch below sets the picture.
-            check = Support.BoolConverter.Apply(Support.ReportContext.ActiveDocument.QuotationForm.chkShowLogo)
+            check = Support.BoolConverter.Apply(Support.ReportContext.ActiveDocument.QuotationDetail.chkShowLogo)
             If check Then
                 Support.InstanceHolder113.Apply(picLogo, Support.SelfHolder013.Invoke(Support.DayHolder.Invoke(Support.DatabaseModule.MessageText, Support.RecordStore.Defaults.LogoFileName)))
                 ' Comparing the stored integer with 0 turns it into a Boolean. Any non-zero value
@@ -211,7 +211,7 @@ Partial Public Class arQuotationA4
 
         ' frm is the same QuotationForm whose chkShowLogo was read for the logo. All client and
         ' document fields therefore come from the screen that is active when the report runs.
-        frm = Support.ReportContext.ActiveDocument.QuotationForm
+        frm = Support.ReportContext.ActiveDocument.QuotationDetail
         Support.ProtectedSelfHolder040.Apply(txtClientName, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtClientName))))
         Support.ProtectedSelfHolder040.Apply(txtClientAddress, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtClientAddress))))
         Support.ProtectedSelfHolder040.Apply(txtClientPhone, Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtClientPhone)))

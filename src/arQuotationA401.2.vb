@@ -8,7 +8,7 @@ Partial Public Class arQuotationA401
     ''' Runs once per detail section and fills that section from the grid row at _rowCount.
     ''' </summary>
     Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As EventArgs)
-        Dim quotationForm As frmQuotationDetail = ReportContext.ActiveDocument.QuotationForm
+        Dim quotationForm As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
 
         ProtectedSelfHolder040.Execute(txtSerialNo, SelfHolder042.Apply(SharedHolder062.Apply(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171568))))))
         ' Sets the base description. The append below reads this text back, so this line must come
@@ -27,7 +27,7 @@ Partial Public Class arQuotationA401
         ProtectedSelfHolder040.Execute(txtRate, SlotHolder026.Apply(SharedHolder124.Apply(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171604)))), StringTable2.GetString(9062)))
 
         ' The screen's tax option picks which of two formats fills the tax column.
-        isChecked = BatchHolder2.Execute(ReportContext.ActiveDocument.QuotationForm.TaxOption)
+        isChecked = BatchHolder2.Execute(ReportContext.ActiveDocument.QuotationDetail.TaxOption)
         If isChecked Then
             ProtectedSelfHolder040.Execute(txtTax, SlotHolder026.Apply(SharedHolder124.Apply(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171608)))), StringTable2.GetString(9062)))
         Else

@@ -29,7 +29,7 @@ Partial Public Class arQuotationA401
         If flag Then
             ' The print-logo tick box is read from the quotation screen of the active document, so
             ' that screen must be open when the report runs.
-            condition = BoolConverter.Run(ReportContext.ActiveDocument.QuotationForm.chkPrintLogo)
+            condition = BoolConverter.Run(ReportContext.ActiveDocument.QuotationDetail.chkPrintLogo)
             If condition Then
                 ' Only this branch leaves the four header boxes untouched, so they keep the
                 ' settings they were designed with.
@@ -206,7 +206,7 @@ Partial Public Class arQuotationA401
         ProtectedSelfHolder040.Run(txtCompanyFooter, DayHolder.Invoke("", RecordStore.Defaults.Activity))
 
         'Customer details
-        quotationForm = ReportContext.ActiveDocument.QuotationForm
+        quotationForm = ReportContext.ActiveDocument.QuotationDetail
         ' Customer fields are copied from the open quotation screen, not from stored data, so
         ' unsaved edits on that screen appear on the printout.
         ProtectedSelfHolder040.Run(txtAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtAddress))))

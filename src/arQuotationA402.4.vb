@@ -9,7 +9,7 @@ Partial Public Class arQuotationA402
     ''' an empty or non-numeric field on the form throws and the report is left unfilled.
     ''' </summary>
     Private Sub FillReportFields(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim fDoc As frmQuotationDetail = ReportContext.ActiveDocument.TheCurrentQuotation
+        Dim fDoc As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
         Me.txtTotHT.Text = Format(CDbl(fDoc.txtTotHT.Text), StringTable2.GetString(9062))
         Me.txtRemise.Text = Format(CDbl(fDoc.txtDiscountAmount.Text), StringTable2.GetString(9062))
         Me.txtHTNetAccount.Text = Format(CDbl(Me.txtTotHT.Text) - CDbl(Me.txtRemise.Text), StringTable2.GetString(9062))
@@ -76,13 +76,13 @@ Partial Public Class arQuotationA402
             Me.lnAccount2.Visible = ResourceReader.ReadInt32(174992) <> 0
         End If
         fDoc = QuotationDetailFormHolder067.QuotationDetailForm
-        docType = ReportContext.ActiveDocument.TheCurrentQuotation.cboDocType.SelectedIndex
+        docType = ReportContext.ActiveDocument.QuotationDetail.cboDocType.SelectedIndex
         ' The title wraps the quotation number between a prefix that depends on the document type
         ' and a shared suffix.
         If docType = ResourceReader.ReadInt32(174996) Then
-            Me.lblDocTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.TheCurrentQuotation.txtDocNumber.Text & StringTable2.GetString(10647)
+            Me.lblDocTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtDocNumber.Text & StringTable2.GetString(10647)
         Else
-            Me.lblDocTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.TheCurrentQuotation.txtDocNumber.Text & StringTable2.GetString(10647)
+            Me.lblDocTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.QuotationDetail.txtDocNumber.Text & StringTable2.GetString(10647)
         End If
     End Sub
 

@@ -23,7 +23,7 @@ Partial Public Class arQuotationA403
         If found Then
             ' The show-logo checkbox is only read when the configured logo file passes the check.
             ' Otherwise the fallback logo is used whatever the checkbox says.
-            flag = BoolConverter.Apply(ReportContext.ActiveDocument.QuotationForm.chkShowLogo)
+            flag = BoolConverter.Apply(ReportContext.ActiveDocument.QuotationDetail.chkShowLogo)
             If flag Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(178244) <> 0)
@@ -204,7 +204,7 @@ Partial Public Class arQuotationA403
         ProtectedSelfHolder040.Apply(txtClientTaxId, DayHolder.Invoke("", RecordStore.Defaults.TaxId))
 
         'Infos du devis
-        quotationForm = ReportContext.ActiveDocument.QuotationForm
+        quotationForm = ReportContext.ActiveDocument.QuotationDetail
         ' The quotation fields are copied from the form's controls at print time, not from a saved
         ' record.
         ProtectedSelfHolder040.Apply(txtReference, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtReference))))
