@@ -212,55 +212,55 @@ Partial Public Class arQuotationA4
         ' frm is the same QuotationForm whose chkShowLogo was read for the logo. All client and
         ' document fields therefore come from the screen that is active when the report runs.
         frm = Support.ReportContext.ActiveDocument.QuotationDetail
-        Support.ProtectedSelfHolder040.Apply(txtClientName, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtClientName))))
-        Support.ProtectedSelfHolder040.Apply(txtClientAddress, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtClientAddress))))
-        Support.ProtectedSelfHolder040.Apply(txtClientPhone, Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtClientPhone)))
+        Support.ProtectedSelfHolder040.Apply(txtClientName, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtCustomerName))))
+        Support.ProtectedSelfHolder040.Apply(txtClientAddress, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtAddress))))
+        Support.ProtectedSelfHolder040.Apply(txtClientPhone, Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtTelephone)))
         ' The Else branch clears txtAttention explicitly, so no earlier text is left in the field
         ' when the cboAttention test fails.
-        check = Support.SlotHolder078.Invoke(Support.PloverHolder.Apply(frm.cboAttention), Support.ResourceReader.ReadInt32(168992), Support.ResourceReader.ReadInt32(168996) <> 0)
+        check = Support.SlotHolder078.Invoke(Support.PloverHolder.Apply(frm.txtContactPerson), Support.ResourceReader.ReadInt32(168992), Support.ResourceReader.ReadInt32(168996) <> 0)
         If check Then
-            Support.ProtectedSelfHolder040.Apply(txtAttention, Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.cboAttention)))
+            Support.ProtectedSelfHolder040.Apply(txtAttention, Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtContactPerson)))
         Else
             Support.ProtectedSelfHolder040.Apply(txtAttention, "")
         End If
-        Support.ProtectedSelfHolder040.Apply(txtPaymentTerms, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtPaymentTerms))))
+        Support.ProtectedSelfHolder040.Apply(txtPaymentTerms, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.cmbPaymentType))))
         Support.ProtectedSelfHolder040.Apply(txtReference, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtReference))))
-        Support.ProtectedSelfHolder040.Apply(txtQuotationNo, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtQuoteNo)))
-        check = Support.SlotHolder078.Invoke(Support.PloverHolder.Apply(frm.txtPaymentTerms), Support.ResourceReader.ReadInt32(169000), Support.ResourceReader.ReadInt32(169004) <> 0)
+        Support.ProtectedSelfHolder040.Apply(txtQuotationNo, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtQuotationId)))
+        check = Support.SlotHolder078.Invoke(Support.PloverHolder.Apply(frm.cmbPaymentType), Support.ResourceReader.ReadInt32(169000), Support.ResourceReader.ReadInt32(169004) <> 0)
         If check Then
             Support.ProtectedSelfHolder040.Apply(txtAddressLine, Support.Holder045.Apply(frm.txtAddress))
         End If
-        Support.ProtectedSelfHolder040.Apply(txtProject, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtProjectName)))
+        Support.ProtectedSelfHolder040.Apply(txtProject, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtSubject)))
         Support.ProtectedSelfHolder040.Apply(txtDelivery, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtDeliveryTerms)))
         ' CType does not range-check the integer read, so the stored value must be a member of
         ' DateFormat. The quotation and delivery dates pass through more conversions before
         ' formatting than the valid-until date does.
-        Support.ProtectedSelfHolder040.Apply(txtQuotationDate, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.InstanceHolder070.Invoke(Support.SelfHolder042.Invoke(Support.GuaranteeHolder.Invoke(Support.InstanceHolder115.Apply(frm.dtpQuotationDate)))), CType(Support.ResourceReader.ReadInt32(169008), DateFormat))))
-        Support.ProtectedSelfHolder040.Apply(txtValidUntil, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.InstanceHolder115.Apply(frm.dtpValidUntil), CType(Support.ResourceReader.ReadInt32(169012), DateFormat))))
-        Support.ProtectedSelfHolder040.Apply(txtDeliveryDate, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.InstanceHolder070.Invoke(Support.SelfHolder042.Invoke(Support.GuaranteeHolder.Invoke(Support.InstanceHolder115.Apply(frm.dtpDeliveryDate)))), CType(Support.ResourceReader.ReadInt32(169016), DateFormat))))
-        Support.ProtectedSelfHolder040.Apply(txtNotes, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtNotes)))
+        Support.ProtectedSelfHolder040.Apply(txtQuotationDate, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.InstanceHolder070.Invoke(Support.SelfHolder042.Invoke(Support.GuaranteeHolder.Invoke(Support.InstanceHolder115.Apply(frm.dtpDateQuotation)))), CType(Support.ResourceReader.ReadInt32(169008), DateFormat))))
+        Support.ProtectedSelfHolder040.Apply(txtValidUntil, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.InstanceHolder115.Apply(frm.dtpDateDue), CType(Support.ResourceReader.ReadInt32(169012), DateFormat))))
+        Support.ProtectedSelfHolder040.Apply(txtDeliveryDate, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.InstanceHolder070.Invoke(Support.SelfHolder042.Invoke(Support.GuaranteeHolder.Invoke(Support.InstanceHolder115.Apply(frm.dtpDateDeliver)))), CType(Support.ResourceReader.ReadInt32(169016), DateFormat))))
+        Support.ProtectedSelfHolder040.Apply(txtNotes, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtRemark)))
 
         ' Each checkbox picks one of two stored flags for its control. The four pairs below follow
         ' the same shape, so a new optional field should get its own pair of flags.
-        check = Support.BoolConverter.Apply(frm.chkShowDeliveryDate)
+        check = Support.BoolConverter.Apply(frm.chkShowDateDeliver)
         If check Then
             Support.Holder009.Apply(txtDeliveryDate, Support.ResourceReader.ReadInt32(169020) <> 0)
         Else
             Support.Holder009.Apply(txtDeliveryDate, Support.ResourceReader.ReadInt32(169024) <> 0)
         End If
-        check = Support.BoolConverter.Apply(frm.chkShowQuotationDate)
+        check = Support.BoolConverter.Apply(frm.chkDateQuotation)
         If check Then
             Support.Holder009.Apply(txtQuotationDate, Support.ResourceReader.ReadInt32(169028) <> 0)
         Else
             Support.Holder009.Apply(txtQuotationDate, Support.ResourceReader.ReadInt32(169032) <> 0)
         End If
-        check = Support.BoolConverter.Apply(frm.chkShowValidUntil)
+        check = Support.BoolConverter.Apply(frm.chkDateDue)
         If check Then
             Support.Holder009.Apply(txtValidUntil, Support.ResourceReader.ReadInt32(169036) <> 0)
         Else
             Support.Holder009.Apply(txtValidUntil, Support.ResourceReader.ReadInt32(169040) <> 0)
         End If
-        check = Support.BoolConverter.Apply(frm.chkShowSignature)
+        check = Support.BoolConverter.Apply(frm.chkPrintApprover)
         If check Then
             Support.Holder009.Apply(lblSignature, Support.ResourceReader.ReadInt32(169044) <> 0)
         Else

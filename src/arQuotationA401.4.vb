@@ -29,7 +29,7 @@ Partial Public Class arQuotationA401
         If flag Then
             ' The print-logo tick box is read from the quotation screen of the active document, so
             ' that screen must be open when the report runs.
-            condition = BoolConverter.Run(ReportContext.ActiveDocument.QuotationDetail.chkPrintLogo)
+            condition = BoolConverter.Run(ReportContext.ActiveDocument.QuotationDetail.chkShowLogo)
             If condition Then
                 ' Only this branch leaves the four header boxes untouched, so they keep the
                 ' settings they were designed with.
@@ -214,32 +214,32 @@ Partial Public Class arQuotationA401
         ProtectedSelfHolder040.Run(txtPostal, SelfHolder042.Invoke(Holder045.Run(quotationForm.txtPostal)))
         ' The phone is printed only when this test on the screen's phone text passes. Otherwise
         ' the box is set to an empty string.
-        condition = SlotHolder078.Invoke(PloverHolder.Run(quotationForm.txtPhone), ResourceReader.ReadInt32(172172), ResourceReader.ReadInt32(172176) <> 0)
+        condition = SlotHolder078.Invoke(PloverHolder.Run(quotationForm.txtTelephone), ResourceReader.ReadInt32(172172), ResourceReader.ReadInt32(172176) <> 0)
         If condition Then
-            ProtectedSelfHolder040.Run(txtPhoneNumber, SelfHolder042.Invoke(Holder045.Run(quotationForm.txtPhone)))
+            ProtectedSelfHolder040.Run(txtPhoneNumber, SelfHolder042.Invoke(Holder045.Run(quotationForm.txtTelephone)))
         Else
             ProtectedSelfHolder040.Run(txtPhoneNumber, "")
         End If
-        ProtectedSelfHolder040.Run(txtManName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtManName))))
-        ProtectedSelfHolder040.Run(txtVatNum, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtVatNum))))
+        ProtectedSelfHolder040.Run(txtManName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtEmployeeName))))
+        ProtectedSelfHolder040.Run(txtVatNum, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtCustomerTaxId))))
         ProtectedSelfHolder040.Run(txtTaxOffice, DayHolder.Invoke("", Holder045.Run(quotationForm.cmbTaxOffice)))
         ' The test is made on the manager name, but the text written comes from the screen's
         ' txtInfo. When the test fails, txtManager is not written at all.
-        condition = SlotHolder078.Invoke(PloverHolder.Run(quotationForm.txtManName), ResourceReader.ReadInt32(172180), ResourceReader.ReadInt32(172184) <> 0)
+        condition = SlotHolder078.Invoke(PloverHolder.Run(quotationForm.txtEmployeeName), ResourceReader.ReadInt32(172180), ResourceReader.ReadInt32(172184) <> 0)
         If condition Then ProtectedSelfHolder040.Run(txtManager, Holder045.Run(quotationForm.txtInfo))
-        ProtectedSelfHolder040.Run(txtBillToName, DayHolder.Invoke("", Holder045.Run(quotationForm.lblBillToName)))
-        ProtectedSelfHolder040.Run(txtFaxNumber, DayHolder.Invoke("", Holder045.Run(quotationForm.txtFax)))
+        ProtectedSelfHolder040.Run(txtBillToName, DayHolder.Invoke("", Holder045.Run(quotationForm.txtCustomerName)))
+        ProtectedSelfHolder040.Run(txtFaxNumber, DayHolder.Invoke("", Holder045.Run(quotationForm.txtFacsimile)))
 
         'Dates
-        ProtectedSelfHolder040.Run(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(172188), DateFormat))))
+        ProtectedSelfHolder040.Run(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDateQuotation)))), CType(ResourceReader.ReadInt32(172188), DateFormat))))
         ' The order date goes straight to formatting, skipping the chain that the quotation and
         ' delivery dates pass through. Each of the three dates takes its own DateFormat value.
         ProtectedSelfHolder040.Run(txtOrderDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Run(quotationForm.dtpOrderDate), CType(ResourceReader.ReadInt32(172192), DateFormat))))
-        ProtectedSelfHolder040.Run(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDeliveryDate)))), CType(ResourceReader.ReadInt32(172196), DateFormat))))
-        ProtectedSelfHolder040.Run(txtTerms, DayHolder.Invoke("", Holder045.Run(quotationForm.txtTerms)))
+        ProtectedSelfHolder040.Run(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDateDeliver)))), CType(ResourceReader.ReadInt32(172196), DateFormat))))
+        ProtectedSelfHolder040.Run(txtTerms, DayHolder.Invoke("", Holder045.Run(quotationForm.txtCondition)))
 
         'Visibility
-        condition = BoolConverter.Run(quotationForm.chkShowDeliveryDate)
+        condition = BoolConverter.Run(quotationForm.chkShowDateDeliver)
         ' Each tick box picks one of two stored flags for its field. Both flags are read, so
         ' swapping them reverses what the tick box does.
         If condition Then
@@ -247,7 +247,7 @@ Partial Public Class arQuotationA401
         Else
             Holder009.Run(txtDeliveryDate, ResourceReader.ReadInt32(172204) <> 0)
         End If
-        condition = BoolConverter.Run(quotationForm.chkShowQuotationDate)
+        condition = BoolConverter.Run(quotationForm.chkDateQuotation)
         If condition Then
             Holder009.Run(txtQuotationDate, ResourceReader.ReadInt32(172208) <> 0)
         Else

@@ -209,33 +209,33 @@ Partial Public Class arQuotationA403
         ' record.
         ProtectedSelfHolder040.Apply(txtReference, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtReference))))
         ProtectedSelfHolder040.Apply(txtSubject, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtSubject))))
-        ProtectedSelfHolder040.Apply(txtContact, SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtContact)))
+        ProtectedSelfHolder040.Apply(txtContact, SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtContactPerson)))
         ' When the payment combo fails its test, txtPayment is set to an empty string, so a value
         ' from a previous run never stays.
-        flag = SlotHolder078.Invoke(PloverHolder.Apply(quotationForm.cmbPayment), ResourceReader.ReadInt32(178696), ResourceReader.ReadInt32(178700) <> 0)
+        flag = SlotHolder078.Invoke(PloverHolder.Apply(quotationForm.cmbPaymentType), ResourceReader.ReadInt32(178696), ResourceReader.ReadInt32(178700) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Apply(txtPayment, SelfHolder042.Invoke(Holder045.Apply(quotationForm.cmbPayment)))
+            ProtectedSelfHolder040.Apply(txtPayment, SelfHolder042.Invoke(Holder045.Apply(quotationForm.cmbPaymentType)))
         Else
             ProtectedSelfHolder040.Apply(txtPayment, "")
         End If
-        ProtectedSelfHolder040.Apply(txtDelivery, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtDelivery))))
-        ProtectedSelfHolder040.Apply(txtTerms, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtTerms))))
-        ProtectedSelfHolder040.Apply(txtRepresentative, DayHolder.Invoke("", Holder045.Apply(quotationForm.cmbRepresentative)))
+        ProtectedSelfHolder040.Apply(txtDelivery, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtDeliveryTerms))))
+        ProtectedSelfHolder040.Apply(txtTerms, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(quotationForm.txtCondition))))
+        ProtectedSelfHolder040.Apply(txtRepresentative, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtEmployeeName)))
         ' The delivery address is only written when the delivery field passes its test. Otherwise
         ' txtDeliveryAddress keeps whatever value it already had.
-        flag = SlotHolder078.Invoke(PloverHolder.Apply(quotationForm.txtDelivery), ResourceReader.ReadInt32(178704), ResourceReader.ReadInt32(178708) <> 0)
-        If flag Then ProtectedSelfHolder040.Apply(txtDeliveryAddress, Holder045.Apply(quotationForm.txtClientAddress))
-        ProtectedSelfHolder040.Apply(txtRemark, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtNotes)))
+        flag = SlotHolder078.Invoke(PloverHolder.Apply(quotationForm.txtDeliveryTerms), ResourceReader.ReadInt32(178704), ResourceReader.ReadInt32(178708) <> 0)
+        If flag Then ProtectedSelfHolder040.Apply(txtDeliveryAddress, Holder045.Apply(quotationForm.txtAddress))
+        ProtectedSelfHolder040.Apply(txtRemark, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtRemark)))
         ProtectedSelfHolder040.Apply(txtFooter, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtFooterNote)))
 
         'Dates
-        ProtectedSelfHolder040.Apply(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(178712), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(quotationForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(178716), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtValidityDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpValidityDate)))), CType(ResourceReader.ReadInt32(178720), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtValidity, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtValidity)))
+        ProtectedSelfHolder040.Apply(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpDateQuotation)))), CType(ResourceReader.ReadInt32(178712), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(quotationForm.dtpDateDeliver), CType(ResourceReader.ReadInt32(178716), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtValidityDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpDateDue)))), CType(ResourceReader.ReadInt32(178720), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtValidity, DayHolder.Invoke("", Holder045.Apply(quotationForm.lblValidDays)))
 
         'Visibilite
-        flag = BoolConverter.Apply(quotationForm.chkShowValidityDate)
+        flag = BoolConverter.Apply(quotationForm.chkDateDue)
         ' Each checkbox picks one of two stored visibility values. Visibility is set on both
         ' branches, so every run resets it for these four fields.
         If flag Then
@@ -243,13 +243,13 @@ Partial Public Class arQuotationA403
         Else
             Holder009.Apply(txtValidityDate, ResourceReader.ReadInt32(178728) <> 0)
         End If
-        flag = BoolConverter.Apply(quotationForm.chkShowQuotationDate)
+        flag = BoolConverter.Apply(quotationForm.chkDateQuotation)
         If flag Then
             Holder009.Apply(txtQuotationDate, ResourceReader.ReadInt32(178732) <> 0)
         Else
             Holder009.Apply(txtQuotationDate, ResourceReader.ReadInt32(178736) <> 0)
         End If
-        flag = BoolConverter.Apply(quotationForm.chkShowDeliveryDate)
+        flag = BoolConverter.Apply(quotationForm.chkShowDateDeliver)
         If flag Then
             Holder009.Apply(txtDeliveryDate, ResourceReader.ReadInt32(178740) <> 0)
         Else

@@ -117,4 +117,21 @@ Public Class clsComboBoxData
         DatabaseModule.DataSet.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' Binds the combo box to the rows the query gives, showing strFieldName and keeping strFieldPK.
+    ''' </summary>
+    Sub ComboBoxBind(ByRef cmbCtrl As ComboBox, ByVal sql As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing)
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then
+            DatabaseModule.Connection.Open()
+        End If
+        DatabaseModule.Command = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
+        DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
+        Dim myDatatable As New DataTable
+        myDatatable.Load(DatabaseModule.Reader)
+        DatabaseModule.Reader.Close()
+        cmbCtrl.ValueMember = strFieldPK
+        cmbCtrl.DisplayMember = strFieldName
+        cmbCtrl.DataSource = myDatatable
+    End Sub
+
 End Class

@@ -263,4 +263,18 @@ Public Class clsDataBase
         ' No row gives False; any nonzero value gives True.
         Return CBool(DatabaseModule.Command.ExecuteScalar)
     End Function
+    ''' <summary>
+    ''' The first column of the first row that the query gives (Nothing when it gives no row).
+    ''' </summary>
+    Public Function ExecuteScalarSQL(ByVal Sql As String) As Object
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        Return DatabaseModule.Command.ExecuteScalar
+    End Function
+    ''' <summary>
+    ''' Runs the named stored procedure with its argument list; True when no exception was raised.
+    ''' </summary>
+    Public Function SetData(ByVal strProcedure As String, ByVal strParams As String) As Boolean
+        Return DoSQL("EXEC " & strProcedure & " " & strParams)
+    End Function
 End Class

@@ -110,19 +110,19 @@ Partial Public Class frmQuotationDetail
 
     Private Sub RecalculateTotal(ByVal sender As Object, ByVal e As System.EventArgs)
         ' CDate throws if either picker's text cannot be read as a date.
-        txtDayDifference.Text = StringDateHelpers.FormatDayDifference(CDate(dtpFromDate.Text), CDate(dtpToDate.Text))
+        lblValidDays.Text = StringDateHelpers.FormatDayDifference(CDate(dtpDateQuotation.Text), CDate(dtpDateDue.Text))
     End Sub
 
     Private Sub ValidateCurrentRow(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim hasNoRows As Boolean = grdItems.RowCount = 0
+        Dim hasNoRows As Boolean = dgvData.RowCount = 0
         ' With no rows, the column's lock state is left unchanged.
         If hasNoRows Then
         Else
             hasNoRows = chkLockColumn.Checked
             If hasNoRows Then
-                grdItems.Columns("").ReadOnly = True
+                dgvData.Columns("").ReadOnly = True
             Else
-                grdItems.Columns("").ReadOnly = False
+                dgvData.Columns("").ReadOnly = False
             End If
         End If
     End Sub

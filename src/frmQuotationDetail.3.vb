@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports Support
 
 Partial Public Class frmQuotationDetail
     Inherits System.Windows.Forms.Form
@@ -54,14 +55,14 @@ Partial Public Class frmQuotationDetail
         Call InitializeProductCombo()
         _documentTypeComboBox.SelectedIndex = RecordStore.Defaults.DocumentTypeIndex
         ' Delete stays disabled unless the form is in edit mode and AllowEdit is True.
-        btnDelete.Enabled = False
-        txtQuotationNo.ReadOnly = True
+        DeleteButton.Enabled = False
+        txtQuotationId.ReadOnly = True
         txtQuotationDate.ReadOnly = True
 
         Dim autoCompleteList As AutoCompleteStringCollection
         Dim toolTip As New ToolTip()
-        toolTip.SetToolTip(btnPrint, "")
-        toolTip.SetToolTip(btnPrint, "")
+        toolTip.SetToolTip(btnPreview, "")
+        toolTip.SetToolTip(btnPreview, "")
         toolTip.SetToolTip(MoveUpButton, "")
         toolTip.SetToolTip(MoveDownButton, "")
 
@@ -71,7 +72,7 @@ Partial Public Class frmQuotationDetail
             If AppFlags.AllowEdit = True Then
                 btnSave.Visible = True
                 btnSave.Enabled = True
-                btnDelete.Enabled = True
+                DeleteButton.Enabled = True
             Else
                 With frmQuotationMain
                     ' CLng throws if the focused cell's text is not numeric or falls outside the
@@ -81,7 +82,7 @@ Partial Public Class frmQuotationDetail
                 Me.Refresh()
                 btnSave.Visible = True
                 btnSave.Enabled = False
-                btnDelete.Enabled = False
+                DeleteButton.Enabled = False
             End If
         Else
             With frmQuotationMain
@@ -127,11 +128,11 @@ Partial Public Class frmQuotationDetail
 
         Try
             If chkShowAll.Checked Then
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New OleDb.OleDbCommand("", DatabaseModule.Connection)
             Else
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New OleDb.OleDbCommand("", DatabaseModule.Connection)
             End If
-            DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.Command)
+            DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(DatabaseModule.Command)
             DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
             DatabaseModule.Adapter.Dispose()
             DatabaseModule.Command.Dispose()
@@ -168,7 +169,7 @@ Partial Public Class frmQuotationDetail
         holder.Control.Controls.Add(_documentTypeComboBox)
         holder.Id = 0
         ' Index 0 puts the selector before the viewer's own tools.
-        ReportViewer.Toolbar.Tools.Insert(0, holder)
+        viewer1.Toolbar.Tools.Insert(0, holder)
     End Sub
 
 #End Region

@@ -108,7 +108,7 @@ Partial Public Class frmQuotationMain
             DatabaseModule.SqlText = "Select Count(ID) From QOTHD"
             ' Blocks only when more than 10 exist; with exactly 10, an 11th can still be
             ' started.
-            If _database.Exec_Count(DatabaseModule.SqlText) > 10 Then
+            If _database.CheckDuplicateID(DatabaseModule.SqlText) > 10 Then
                 MessageBox.Show("The number of quotations allowed in this edition has been reached.", "Quotation", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return
             End If

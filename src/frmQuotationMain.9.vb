@@ -72,7 +72,7 @@ Partial Public Class frmQuotationMain
             ' a message instead.
             If AppFlags.IsQuietMode Then
                 DatabaseModule.SqlText = StringTable2.GetString(226136)
-                If _database.GetRecordCount(DatabaseModule.SqlText) > ResourceReader.ReadInt32(107176) Then
+                If _database.CheckDuplicateID(DatabaseModule.SqlText) > ResourceReader.ReadInt32(107176) Then
                     MessageBox.Show(StringTable2.GetString(73233), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(107180), MessageBoxButtons), CType(ResourceReader.ReadInt32(107184), MessageBoxIcon))
                     Return
                 End If

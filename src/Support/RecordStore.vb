@@ -57,6 +57,16 @@ Namespace Global.Support
             Public BarcodeSettings As String
             ''' <summary>The logo's file name, under the program's data folder.</summary>
             Public LogoFile As String
+            ''' <summary>The quotation window's defaults: report layout, next number, payment term,
+            ''' remarks, days of validity and status of a new quotation.</summary>
+            Public DocumentTypeIndex As Integer
+            Public QuotationNo As Long
+            Public PaymentTermIndex As Integer
+            Public Remarks As String
+            Public ValidityDays As Integer
+            Public StatusId As Integer
+            ''' <summary>The quotation whose header the quotation window reads.</summary>
+            Public Value As Integer
         End Structure
 
         Public Structure ReceiptRecord

@@ -1,5 +1,5 @@
 ' Stand-in for the plain controls of DevComponents DotNetBar (LabelX, PanelEx, and in .Controls:
-' ProgressBarX, SlidePanel, DataGridViewX and its input and button columns), which no registry
+' ProgressBarX, CircularProgress, SlidePanel, DataGridViewX and its input and button columns), which no registry
 ' here serves. Each is the matching Windows Forms control; style settings are kept and change
 ' nothing in the drawing.
 Namespace DevComponents.DotNetBar
@@ -69,6 +69,20 @@ Namespace DevComponents.DotNetBar.Controls
 
     Public Class SlidePanel
         Inherits Panel
+    End Class
+
+    ''' <summary>The spinning busy sign: a marquee bar that moves while IsRunning is True.</summary>
+    Public Class CircularProgress
+        Inherits ProgressBar
+
+        Public Property IsRunning As Boolean
+            Get
+                Return Style = ProgressBarStyle.Marquee
+            End Get
+            Set(value As Boolean)
+                Style = If(value, ProgressBarStyle.Marquee, ProgressBarStyle.Blocks)
+            End Set
+        End Property
     End Class
 
     Public Class DataGridViewX
