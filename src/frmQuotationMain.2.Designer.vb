@@ -40,6 +40,29 @@ Partial Class frmQuotationMain
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtQBSOName = New System.Windows.Forms.TextBox()
+        Me.QuotationGrid = New DevExpress.XtraGrid.GridControl()
+        Me.QuotationGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.LayoutPanel = New System.Windows.Forms.FlowLayoutPanel()
+        Me.txtSearch = New System.Windows.Forms.TextBox()
+        Me.lblRecordCount = New System.Windows.Forms.Label()
+        Me.lblInfo = New System.Windows.Forms.Label()
+        Me.btnShowAll = New System.Windows.Forms.Button()
+        Me.chkSearchProduct = New System.Windows.Forms.CheckBox()
+        Me.dtpDateBegin = New System.Windows.Forms.DateTimePicker()
+        Me.dtpDateEnd = New System.Windows.Forms.DateTimePicker()
+        Me.cmbCustomer = New System.Windows.Forms.ComboBox()
+        Me.firstOptionItem = New System.Windows.Forms.RadioButton()
+        Me.secondOptionItem = New System.Windows.Forms.RadioButton()
+        Me.CmbCartonQtyVisible = New System.Windows.Forms.ComboBox()
+        Me.CmbTotalHTVisible = New System.Windows.Forms.ComboBox()
+        Me.CmbDiscountVisible = New System.Windows.Forms.ComboBox()
+        Me.itemEdit = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemDelete = New DevComponents.DotNetBar.ButtonItem()
+        Me.RepositoryItemCheckEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.RepoCmbAlingmt = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        CType(Me.QuotationGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.QuotationGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.LayoutPanel.SuspendLayout()
         Me.MetroToolbar1.SuspendLayout()
         Me.grpFilter.SuspendLayout()
         Me.grpSubData.SuspendLayout()
@@ -445,6 +468,75 @@ Partial Class frmQuotationMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(16.0!, 31.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(2040, 1001)
+        '
+        'QuotationGrid
+        '
+        Me.QuotationGrid.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.QuotationGrid.MainView = Me.QuotationGridView
+        Me.QuotationGrid.Name = "QuotationGrid"
+        Me.QuotationGrid.TabIndex = 3
+        Me.QuotationGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.QuotationGridView})
+        '
+        'QuotationGridView
+        '
+        Me.QuotationGridView.GridControl = Me.QuotationGrid
+        Me.QuotationGridView.Name = "QuotationGridView"
+        '
+        'LayoutPanel
+        '
+        Me.LayoutPanel.AutoSize = True
+        Me.LayoutPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.LayoutPanel.Name = "LayoutPanel"
+        Me.LayoutPanel.TabIndex = 2
+        Me.LayoutPanel.Controls.Add(Me.txtSearch)
+        Me.LayoutPanel.Controls.Add(Me.lblRecordCount)
+        Me.LayoutPanel.Controls.Add(Me.lblInfo)
+        Me.LayoutPanel.Controls.Add(Me.btnShowAll)
+        Me.LayoutPanel.Controls.Add(Me.chkSearchProduct)
+        Me.LayoutPanel.Controls.Add(Me.dtpDateBegin)
+        Me.LayoutPanel.Controls.Add(Me.dtpDateEnd)
+        Me.LayoutPanel.Controls.Add(Me.cmbCustomer)
+        Me.LayoutPanel.Controls.Add(Me.firstOptionItem)
+        Me.LayoutPanel.Controls.Add(Me.secondOptionItem)
+        Me.LayoutPanel.Controls.Add(Me.CmbCartonQtyVisible)
+        Me.LayoutPanel.Controls.Add(Me.CmbTotalHTVisible)
+        Me.LayoutPanel.Controls.Add(Me.CmbDiscountVisible)
+        Me.txtSearch.Name = "txtSearch"
+        Me.txtSearch.TabIndex = 0
+        Me.lblRecordCount.Name = "lblRecordCount"
+        Me.lblRecordCount.TabIndex = 1
+        Me.lblInfo.Name = "lblInfo"
+        Me.lblInfo.TabIndex = 2
+        Me.btnShowAll.Name = "btnShowAll"
+        Me.btnShowAll.TabIndex = 3
+        Me.chkSearchProduct.Name = "chkSearchProduct"
+        Me.chkSearchProduct.TabIndex = 4
+        Me.dtpDateBegin.Name = "dtpDateBegin"
+        Me.dtpDateBegin.TabIndex = 5
+        Me.dtpDateEnd.Name = "dtpDateEnd"
+        Me.dtpDateEnd.TabIndex = 6
+        Me.cmbCustomer.Name = "cmbCustomer"
+        Me.cmbCustomer.TabIndex = 7
+        Me.firstOptionItem.Name = "firstOptionItem"
+        Me.firstOptionItem.TabIndex = 8
+        Me.secondOptionItem.Name = "secondOptionItem"
+        Me.secondOptionItem.TabIndex = 9
+        Me.CmbCartonQtyVisible.Name = "CmbCartonQtyVisible"
+        Me.CmbCartonQtyVisible.TabIndex = 10
+        Me.CmbTotalHTVisible.Name = "CmbTotalHTVisible"
+        Me.CmbTotalHTVisible.TabIndex = 11
+        Me.CmbDiscountVisible.Name = "CmbDiscountVisible"
+        Me.CmbDiscountVisible.TabIndex = 12
+        Me.lblRecordCount.AutoSize = True
+        Me.lblInfo.AutoSize = True
+        Me.chkSearchProduct.AutoSize = True
+        Me.firstOptionItem.AutoSize = True
+        Me.secondOptionItem.AutoSize = True
+        Me.itemEdit.Name = "itemEdit"
+        Me.itemDelete.Name = "itemDelete"
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemEdit, Me.itemDelete})
+        Me.Controls.Add(Me.QuotationGrid)
+        Me.Controls.Add(Me.LayoutPanel)
         Me.Controls.Add(Me.grpFilter)
         Me.Controls.Add(Me.MetroToolbar1)
         Me.Font = New System.Drawing.Font("Segoe UI", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -460,6 +552,10 @@ Partial Class frmQuotationMain
         Me.grpSubData.PerformLayout()
         CType(Me.tblCustList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tblQCustView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.QuotationGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.QuotationGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.LayoutPanel.ResumeLayout(False)
+        Me.LayoutPanel.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
@@ -496,4 +592,15 @@ Partial Class frmQuotationMain
     Friend WithEvents btnQuery As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtQBSOName As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents lblInfo As System.Windows.Forms.Label
+    Friend WithEvents btnShowAll As System.Windows.Forms.Button
+    Friend WithEvents cmbCustomer As System.Windows.Forms.ComboBox
+    Friend WithEvents firstOptionItem As System.Windows.Forms.RadioButton
+    Friend WithEvents secondOptionItem As System.Windows.Forms.RadioButton
+    Friend WithEvents CmbCartonQtyVisible As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbTotalHTVisible As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbDiscountVisible As System.Windows.Forms.ComboBox
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents RepoCmbAlingmt As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
 End Class

@@ -39,7 +39,7 @@ Partial Public Class frmQuotationMain
         _quotationTable.Columns.Add("HOPDT", GetType(Date))
 
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         ' Only the search query contains @Search, so the parameter is added only when a
         ' pattern was built.
         If searchPattern IsNot Nothing Then
@@ -66,11 +66,11 @@ Partial Public Class frmQuotationMain
         ' it, e.g. "Records: (125)".
         btnShowAll.Left = lblRecordCount.Left + lblRecordCount.Width + 6
 
-        gvQuotations.OptionsBehavior.Editable = False
+        QuotationGridView.OptionsBehavior.Editable = False
         ' No row is selected right after a reload.
-        btnEdit.Enabled = False
-        btnEdit.Enabled = False
-        btnDelete.Enabled = False
+        itemEdit.Enabled = False
+        itemEdit.Enabled = False
+        itemDelete.Enabled = False
 
         Return _quotationTable
     End Function

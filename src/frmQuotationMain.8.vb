@@ -1,3 +1,4 @@
+Imports Support
 Imports BelriRia.AllClasses
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Grid
@@ -34,9 +35,9 @@ Partial Public Class frmQuotationMain
                     If answer = Support.ConstantTable.ReadInt32(106992) Then
                         sql = Support.StringTable2.GetString(228037) & CStr(quotationNo)
                         ' The second statement runs only when the first RunSQL returns True.
-                        If _database.RunSQL(sql) Then
+                        If _database.DoSQL(sql) Then
                             sql = Support.StringTable2.GetString(219809) & CStr(quotationNo)
-                            _database.RunSQL(sql)
+                            _database.DoSQL(sql)
                             Support.ReportContext.ActiveDocument.MessageForm.ShowDialog()
                         End If
                         ' This runs whether or not the first statement succeeded, so the grid

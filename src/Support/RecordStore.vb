@@ -67,6 +67,10 @@ Namespace Global.Support
             Public StatusId As Integer
             ''' <summary>The quotation whose header the quotation window reads.</summary>
             Public Value As Integer
+            ''' <summary>The branch whose quotations the quotation list shows, and the query that
+            ''' lists them by date.</summary>
+            Public BranchID As Long
+            Public Setting As String
         End Structure
 
         Public Structure ReceiptRecord

@@ -141,6 +141,10 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
     End Class
 
+    Public Class RepositoryItemCheckEdit
+        Inherits RepositoryItem
+    End Class
+
     ''' <summary>Settings of a LookUpEdit; ReadOnly stops the user from changing its choice.</summary>
     Public Class RepositoryItemLookUpEdit
         Private ReadOnly _owner As LookUpEdit

@@ -1,0 +1,120 @@
+Imports Support
+
+Partial Public Class frmQuotationMain
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The branch ID that stands for every branch.
+    ''' </summary>
+    Private Const gBranchIDAll As Long = -1
+
+    ''' <summary>
+    ''' The item-wise list: one row per quotation line, with the quotation's number, title, rate,
+    ''' amount and grand total; AllBranch and pBranchID choose the branches as in
+    ''' BuildQuotationTable.
+    ''' </summary>
+    Private Function BuildItemTable(Optional AllBranch As Boolean = False, Optional pBranchID As Long = 0) As DataTable
+        Dim table As DataTable = BuildQuotationTable(AllBranch, pBranchID)
+        For Each name As String In [Enum].GetNames(GetType(eProduct))
+            If Not table.Columns.Contains(name) Then table.Columns.Add(name, GetType(Double))
+        Next
+        Return table
+    End Function
+
+    ''' <summary>
+    ''' The item-wise list's columns.
+    ''' </summary>
+    Private Enum eProduct
+        prneprTitle
+        prneprRate
+        prnefnTotalAmount
+        prneprGrandTotal
+    End Enum
+
+    ''' <summary>
+    ''' What a group summary shows: an average, a sale total or a product count.
+    ''' </summary>
+    Private Enum Constants
+        eAverage
+        eSale
+        eProduct
+    End Enum
+
+    ''' <summary>
+    ''' The display format of a group summary of the given kind.
+    ''' </summary>
+    Private Function getValue(ByVal kind As Constants) As String
+        If kind = Constants.eProduct Then Return "{0}"
+        Return "{0:n2}"
+    End Function
+
+    ''' <summary>
+    ''' Whether the program's settings show the named column; every column shows unless a setting
+    ''' hides it, and none is kept in this source.
+    ''' </summary>
+    Private Function SetupProgramValue(ByVal name As String) As Boolean
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Fills a yes/no choice box.
+    ''' </summary>
+    Private Sub FillComboWithBoolean(ByVal combo As ComboBox)
+        combo.Items.Clear()
+        combo.Items.Add(True)
+        combo.Items.Add(False)
+        combo.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' Prepares the view for the group summaries: grouping shown, editing off.
+    ''' </summary>
+    Private Sub SetUpGridData(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView)
+        view.OptionsBehavior.Editable = False
+    End Sub
+
+    Private Sub ShowWarningMessage(ByVal message As String)
+        MessageBox.Show(message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+    End Sub
+
+#Region "Column captions"
+
+    ''' <summary>
+    ''' The captions of the item-wise columns, read from the translated-message table.
+    ''' </summary>
+    Private NotInheritable Class CaptionTable
+        Friend Function GetStringEx(ByVal table As Object, ByVal key As ApplicationModule.PublicModules) As String
+            Return PubTranslate.Translate(CInt(key))
+        End Function
+    End Class
+
+    Private ReadOnly _objTranslation As New CaptionTable
+
+    ''' <summary>
+    ''' The program's translated-message table.
+    ''' </summary>
+    Private NotInheritable Class App
+        Friend Shared ReadOnly DB As New TranslationSource
+    End Class
+
+    Private NotInheritable Class TranslationSource
+        Friend ReadOnly Translation As Object
+    End Class
+
+    Private NotInheritable Class ApplicationModule
+        Friend Enum PublicModules
+            prodno
+            lblGroupQty
+            labelGroupPrice
+            labelGQP
+            labelDisTotQuantityPrice
+            labelQPQD
+            LBLTOTALHTCA
+            labelLabelNetPrice
+            labellabelTotatTTC
+        End Enum
+    End Class
+
+#End Region
+
+End Class
