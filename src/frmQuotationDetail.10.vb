@@ -10,7 +10,7 @@ Partial Public Class frmQuotationDetail
     ''' Recalculates one quotation line after a cell in it changes, then refreshes the totals for
     ''' the paths that change amounts.
     ''' </summary>
-    Private Sub RecalculateRowTotals(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub RecalculateRowTotals(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvData.CellEndEdit
         Dim grossAmount, discountAmount, rowAmount, lineDiscount, lineAmount As Double
         Dim firstCheck, secondCheck As Boolean
         ' Case numbers are offsets from a base column read at run time, so moving a column changes
@@ -76,7 +76,7 @@ Partial Public Class frmQuotationDetail
     ''' Click actions are chosen by column offset from a base read at run time. Offsets other than
     ''' 0, 1 and 6 do nothing.
     ''' </summary>
-    Private Sub HandleGridCellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub HandleGridCellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvData.CellContentClick
         Select Case LineItemHolder.Invoke(e) - ResourceReader.ReadInt32(100808)
             Case 0
                 ' Both the save and the code check take a value looked up in the grid by the

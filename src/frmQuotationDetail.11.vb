@@ -12,7 +12,7 @@ Partial Public Class frmQuotationDetail
         Dim b As Boolean = Holder043.Invoke(pnlCodeLookup)
     End Sub
 
-    Private Sub RefreshControlStates(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RefreshControlStates(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSelection.CheckedChanged
         Dim h As Integer
         If Not BoolConverter.Invoke(chkSelection) OrElse Not LotTracking.Invoke(chkSelection) Then
             h = ResourceReader.ReadInt32(100820)
@@ -30,7 +30,7 @@ Partial Public Class frmQuotationDetail
         Dim b As Boolean = Holder043.Invoke(txtSelection)
     End Sub
 
-    Private Sub SelectCustomer(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SelectCustomer(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchCustomer.Click
         ' The customer dialog passes the chosen entry back through this shared field, so it is
         ' cleared first to keep a stale value from being loaded when nothing is chosen.
         DatabaseModule.UserName = ""

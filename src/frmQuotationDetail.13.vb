@@ -29,7 +29,7 @@ Partial Public Class frmQuotationDetail
         End Try
     End Sub
 
-    Private Sub SaveButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
         Dim lookupSql As String
         Dim rowIndex, lastRow As Integer
         Dim numberBox As TextBox

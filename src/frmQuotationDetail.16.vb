@@ -67,7 +67,7 @@ Partial Public Class frmQuotationDetail
         ' Converting True to Byte gives 255, while GetCheckedValue returns 1.
         If Ischeck.Checked Then Return True Else Return False
     End Function
-    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
     Private Sub OnCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -112,7 +112,7 @@ Partial Public Class frmQuotationDetail
         Call CalculateTotals()
     End Sub
 
-    Private Sub OnSelectEmployeeClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectEmployeeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEmployee.Click
         ' This is cleared first so that only a value set while frmEmployee is open gets passed on.
         DatabaseModule.UserName = ""
         AppFlags.SelectMode = True

@@ -8,7 +8,7 @@ Partial Public Class frmQuotationDetail
     ''' <summary>
     ''' An empty grid only shows a message and returns focus to item entry; no report is built.
     ''' </summary>
-    Private Sub SaveQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
         If Me.dgvData.RowCount = 0 Then
             MessageBox.Show(mmsgRsPleaseSaved, ApplicationTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.txtSearch.Focus()
@@ -114,7 +114,7 @@ Partial Public Class frmQuotationDetail
         End If
     End Sub
 
-    Private Sub ShowQuotationRange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowQuotationRange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpDateQuotation.ValueChanged, dtpDateDue.ValueChanged
         ' CDate parses the pickers' text in the current culture and throws if it cannot. The day
         ' count runs from the From date to the To date.
         Me.lblValidDays.Text = StringDateHelpers.FormatDayDifference(CDate(Me.dtpDateQuotation.Text), CDate(Me.dtpDateDue.Text))

@@ -19,7 +19,7 @@ Partial Public Class frmQuotationDetail
         If txtQty.Text = "" Or Val(txtQty.Text) = Support.ResourceReader.ReadInt32(103840) Then txtQty.Text = CStr(Support.ResourceReader.ReadInt32(103844))
     End Sub
 
-    Private Sub MoveRowUp(sender As Object, e As EventArgs)
+    Private Sub MoveRowUp(sender As Object, e As EventArgs) Handles btnMoveUp.Click, MoveUpButton.Click
         If dgvData.RowCount = Support.ResourceReader.ReadInt32(103848) Then Exit Sub
         Try
             With dgvData
@@ -40,7 +40,7 @@ Partial Public Class frmQuotationDetail
         End Try
     End Sub
 
-    Private Sub MoveRowDown(sender As Object, e As EventArgs)
+    Private Sub MoveRowDown(sender As Object, e As EventArgs) Handles btnMoveDown.Click, MoveDownButton.Click
         If dgvData.RowCount = Support.ResourceReader.ReadInt32(103876) Then Exit Sub
         Try
             With dgvData
@@ -58,7 +58,7 @@ Partial Public Class frmQuotationDetail
         End Try
     End Sub
 
-    Private Sub OnTabSelectionChanged(sender As Object, e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs)
+    Private Sub OnTabSelectionChanged(sender As Object, e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs) Handles tabDataMain.SelectedTabChanged
         ' Tab indexes other than 0, 1 and 2 leave both indicators unchanged.
         Select Case tabDataMain.SelectedTabIndex
             Case 0

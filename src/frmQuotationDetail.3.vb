@@ -17,7 +17,7 @@ Partial Public Class frmQuotationDetail
     ''' Runs before the focused control sees the key only because the form load sets KeyPreview to
     ''' True.
     ''' </summary>
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         'Add Key F5 for Save 
         Select Case (e.KeyCode)
@@ -36,7 +36,7 @@ Partial Public Class frmQuotationDetail
         End Select
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         With lblcaption
             .Font = New Font("", 12.0!, FontStyle.Bold, GraphicsUnit.Point, CType(186, Byte))

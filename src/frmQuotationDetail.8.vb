@@ -86,7 +86,7 @@ Partial Public Class frmQuotationDetail
         End If
     End Sub
 
-    Private Sub SelectProduct(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SelectProduct(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchProduct.Click
         DatabaseModule.UserName = ""
         AppFlags.IsProductSelection = True
         AppFlags.IsQuotationMode = True
@@ -102,7 +102,7 @@ Partial Public Class frmQuotationDetail
         Dim focusResult As Boolean = txtSearch.Focus()
     End Sub
 
-    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ReleaseMyControl(Me)
         ReleaseReportObjects(Me)

@@ -14,7 +14,7 @@ Imports Support
 Partial Public Class frmQuotationMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnSaveButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnSaveButtonClick(sender As Object, e As EventArgs) Handles btnQuery.Click
         Try
             ' The same item-wise or quotation-wise branch appears in OnQuantityKeyPress, so a
             ' change to one should be made in both. Columns and summaries are configured only
@@ -35,7 +35,7 @@ Partial Public Class frmQuotationMain
         End Try
     End Sub
 
-    Private Sub OnLoadQuotation(sender As Object, e As EventArgs)
+    Private Sub OnLoadQuotation(sender As Object, e As EventArgs) Handles QuotationGridView.DoubleClick
         If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(QuotationGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
         Try
             ' The value read from resultGridView is kept in _cachedTotal, and the checks that
@@ -64,7 +64,7 @@ Partial Public Class frmQuotationMain
         End Try
     End Sub
 
-    Private Sub OnQuantityKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnQuantityKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
         If SlotHolder106.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(txtSearch)), "", ConstantTable.ReadInt32(106632) <> 0) = ConstantTable.ReadInt32(106636) Or EmptyStringCheck.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(txtSearch))) = ConstantTable.ReadInt32(106640) Then Exit Sub
         If InstanceHolder023.Invoke(e) = ConstantTable.ReadInt32(106644) Then
             LoginValidator.Invoke(e, ConstantTable.ReadInt32(106648) <> 0)
@@ -87,7 +87,7 @@ Partial Public Class frmQuotationMain
         End If
     End Sub
 
-    Private Sub OnFormKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnFormKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ConstantTable.ReadInt32(106692) Then
             HandleEmptyClick(sender, e)
             StockTracker2.Invoke(e, ConstantTable.ReadInt32(106696) <> 0)

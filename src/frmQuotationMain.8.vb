@@ -101,7 +101,7 @@ Partial Public Class frmQuotationMain
     ''' Exports the grid as PDF and opens it. With no Try here, an exception skips the closing
     ''' toolbar assignment.
     ''' </summary>
-    Private Sub PrintQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem37.Click
         Dim saveDialog As SaveFileDialog
         Dim printLink As DevExpress.XtraPrinting.PrintableComponentLink
         Dim printSystem As DevExpress.XtraPrinting.PrintingSystem

@@ -61,7 +61,7 @@ Partial Public Class frmQuotationMain
         Return _quotationTable
     End Function
 
-    Private Sub HandleSaveRequest(sender As Object, e As EventArgs)
+    Private Sub HandleSaveRequest(sender As Object, e As EventArgs) Handles ButtonItem3.Click
         Dim QuotationID As Long
         If Not (TryCast(Me.QuotationGrid.MainView, GridView).RowCount = ResourceReader.ReadInt32(107164)) Then
             QuotationID = CLng(Me.QuotationGridView.GetRowCellValue(Me.QuotationGridView.FocusedRowHandle, Me.QuotationGridView.Columns(StringTable2.GetString(205762))))
