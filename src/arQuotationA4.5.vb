@@ -17,7 +17,7 @@ Partial Public Class arQuotationA4
         ' outerCheck first holds the logo-file test, but it is reused later for the Phone/Fax test
         ' and the City test. Its logo meaning ends with the first If block, so don't read it as a
         ' logo flag after that.
-        Dim outerCheck As Boolean = Support.SlotHolder115.Invoke(Support.DayHolder.Invoke(Support.DatabaseModule.MessageText, Support.RecordStore.Defaults.LogoFileName))
+        Dim outerCheck As Boolean = Support.SlotHolder115.Invoke(Support.DayHolder.Invoke(Support.DatabaseModule.MessageText, Support.RecordStore.Defaults.LogoFile))
         Dim check As Boolean
 
         If outerCheck Then
@@ -25,7 +25,7 @@ Partial Public Class arQuotationA4
             ' is not consulted and the fallback branch below sets the picture.
             check = Support.BoolConverter.Apply(Support.ReportContext.ActiveDocument.QuotationDetail.chkShowLogo)
             If check Then
-                Support.InstanceHolder113.Apply(picLogo, Support.SelfHolder013.Invoke(Support.DayHolder.Invoke(Support.DatabaseModule.MessageText, Support.RecordStore.Defaults.LogoFileName)))
+                Support.InstanceHolder113.Apply(picLogo, Support.SelfHolder013.Invoke(Support.DayHolder.Invoke(Support.DatabaseModule.MessageText, Support.RecordStore.Defaults.LogoFile)))
                 ' Comparing the stored integer with 0 turns it into a Boolean. Any non-zero value
                 ' counts as True, not just 1.
                 Support.Holder009.Apply(picLogo, Support.ResourceReader.ReadInt32(168540) <> 0)
@@ -207,7 +207,7 @@ Partial Public Class arQuotationA4
             ' text.
             Support.ProtectedSelfHolder040.Apply(txtAddress, Support.InstanceHolder095.Invoke(Support.TextConverter.Apply(txtAddress), Support.StringTable2.GetString(130359), emailWebText))
         End If
-        Support.ProtectedSelfHolder040.Apply(txtCompanyTaxNo, Support.DayHolder.Invoke("", Support.RecordStore.Defaults.TaxRegistrationNo))
+        Support.ProtectedSelfHolder040.Apply(txtCompanyTaxNo, Support.DayHolder.Invoke("", Support.RecordStore.Defaults.TaxId))
 
         ' frm is the same QuotationForm whose chkShowLogo was read for the logo. All client and
         ' document fields therefore come from the screen that is active when the report runs.

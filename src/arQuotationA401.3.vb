@@ -43,12 +43,12 @@ Partial Public Class arQuotationA401
                 txtReference.Text = ""
             End If
 
-            If RecordStore.Defaults.AfficherLogo Then
+            If RecordStore.Defaults.ShowLogo Then
                 ' The logo path is the base folder joined to the configured file name; when that
                 ' file is missing, no image is loaded.
-                If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.FichierLogo) Then
+                If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
                     ' Image.FromFile keeps the file locked while the image is held.
-                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.FichierLogo)
+                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
                     picLogo.Visible = ResourceReader.ReadInt32(171628) <> 0
                 Else
                     picLogo.Visible = ResourceReader.ReadInt32(171632) <> 0
@@ -64,7 +64,7 @@ Partial Public Class arQuotationA401
                 End If
             End If
 
-            If RecordStore.Defaults.AfficherDate Then
+            If RecordStore.Defaults.ShowDate Then
                 lblDate.Text = Format(.dtpDateQuotation.Value, StringTable2.GetString(22572))
                 lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(171656))
             End If

@@ -22,7 +22,7 @@ Partial Public Class arQuotationA401
         Dim quotationForm As frmQuotationDetail
         ' flag only selects the logo branch here. It is reassigned in the phone and address
         ' blocks, so it carries no logo meaning after that.
-        Dim flag As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName))
+        Dim flag As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile))
         Dim condition As Boolean
 
         'Logo
@@ -33,7 +33,7 @@ Partial Public Class arQuotationA401
             If condition Then
                 ' Only this branch leaves the four header boxes untouched, so they keep the
                 ' settings they were designed with.
-                InstanceHolder113.Run(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
+                InstanceHolder113.Run(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Run(picLogo, ResourceReader.ReadInt32(171720) <> 0)
                 AssetHolder2.Run(picLogo)
             Else
@@ -98,32 +98,32 @@ Partial Public Class arQuotationA401
         If condition Then
             ' All three cases use And, not AndAlso, so both phone checks are always evaluated. If
             ' neither phone passes, phones stays String.Empty.
-            flag = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171812) <> 0) = ResourceReader.ReadInt32(171816), 1, 0) = ResourceReader.ReadInt32(171820) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171824) <> 0) = ResourceReader.ReadInt32(171828), 1, 0) = ResourceReader.ReadInt32(171832)
+            flag = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171812) <> 0) = ResourceReader.ReadInt32(171816), 1, 0) = ResourceReader.ReadInt32(171820) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171824) <> 0) = ResourceReader.ReadInt32(171828), 1, 0) = ResourceReader.ReadInt32(171832)
             If flag Then
-                phones = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone1, StringTable2.GetString(295725), RecordStore.Defaults.Phone2)
+                phones = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone, StringTable2.GetString(295725), RecordStore.Defaults.Phone2)
             Else
                 ' Only the first phone is present. It gets its own label, and the second label is
                 ' dropped.
-                condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171836) <> 0) = ResourceReader.ReadInt32(171840), 1, 0) = ResourceReader.ReadInt32(171844) And SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171848) <> 0) = ResourceReader.ReadInt32(171852)
+                condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171836) <> 0) = ResourceReader.ReadInt32(171840), 1, 0) = ResourceReader.ReadInt32(171844) And SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171848) <> 0) = ResourceReader.ReadInt32(171852)
                 If condition Then
-                    phones = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone1)
+                    phones = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone)
                 Else
                     ' Only the second phone is present. It uses a separate label string, not the
                     ' one used in the two-phone case.
-                    condition = SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171856) <> 0) = ResourceReader.ReadInt32(171860) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171864) <> 0) = ResourceReader.ReadInt32(171868), 1, 0) = ResourceReader.ReadInt32(171872)
+                    condition = SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171856) <> 0) = ResourceReader.ReadInt32(171860) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171864) <> 0) = ResourceReader.ReadInt32(171868), 1, 0) = ResourceReader.ReadInt32(171872)
                     If condition Then phones = DayHolder.Invoke(StringTable2.GetString(295746), RecordStore.Defaults.Phone2)
                 End If
             End If
         Else
-            condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171876) <> 0) = ResourceReader.ReadInt32(171880), 1, 0) = ResourceReader.ReadInt32(171884) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171888) <> 0) = ResourceReader.ReadInt32(171892), 1, 0) = ResourceReader.ReadInt32(171896)
+            condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171876) <> 0) = ResourceReader.ReadInt32(171880), 1, 0) = ResourceReader.ReadInt32(171884) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171888) <> 0) = ResourceReader.ReadInt32(171892), 1, 0) = ResourceReader.ReadInt32(171896)
             If condition Then
-                phones = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone1, StringTable2.GetString(295780), RecordStore.Defaults.Phone2)
+                phones = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone, StringTable2.GetString(295780), RecordStore.Defaults.Phone2)
             Else
-                condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171900) <> 0) = ResourceReader.ReadInt32(171904), 1, 0) = ResourceReader.ReadInt32(171908) And SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171912) <> 0) = ResourceReader.ReadInt32(171916)
+                condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171900) <> 0) = ResourceReader.ReadInt32(171904), 1, 0) = ResourceReader.ReadInt32(171908) And SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171912) <> 0) = ResourceReader.ReadInt32(171916)
                 If condition Then
-                    phones = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone1)
+                    phones = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone)
                 Else
-                    condition = SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171920) <> 0) = ResourceReader.ReadInt32(171924) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171928) <> 0) = ResourceReader.ReadInt32(171932), 1, 0) = ResourceReader.ReadInt32(171936)
+                    condition = SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171920) <> 0) = ResourceReader.ReadInt32(171924) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171928) <> 0) = ResourceReader.ReadInt32(171932), 1, 0) = ResourceReader.ReadInt32(171936)
                     If condition Then phones = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Defaults.Phone2)
                 End If
             End If

@@ -44,9 +44,9 @@ Partial Public Class arQuotationA403
         End If
 
         If RecordStore.Defaults.ShowLogo Then
-            If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName) Then
+            If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
                 ' Image.FromFile keeps the logo file locked until the image is disposed.
-                picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName)
+                picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
                 picLogo.Visible = ResourceReader.ReadInt32(178208) <> 0
             Else
                 picLogo.Visible = ResourceReader.ReadInt32(178212) <> 0
