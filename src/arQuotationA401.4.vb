@@ -22,18 +22,18 @@ Partial Public Class arQuotationA401
         Dim quotationForm As frmQuotationDetail
         ' flag only selects the logo branch here. It is reassigned in the phone and address
         ' blocks, so it carries no logo meaning after that.
-        Dim flag As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName))
+        Dim flag As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile))
         Dim condition As Boolean
 
         'Logo
         If flag Then
             ' The print-logo tick box is read from the quotation screen of the active document, so
             ' that screen must be open when the report runs.
-            condition = BoolConverter.Run(ReportContext.ActiveDocument.QuotationForm.chkPrintLogo)
+            condition = BoolConverter.Run(ReportContext.ActiveDocument.QuotationDetail.chkShowLogo)
             If condition Then
                 ' Only this branch leaves the four header boxes untouched, so they keep the
                 ' settings they were designed with.
-                InstanceHolder113.Run(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
+                InstanceHolder113.Run(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Run(picLogo, ResourceReader.ReadInt32(171720) <> 0)
                 AssetHolder2.Run(picLogo)
             Else
@@ -98,32 +98,32 @@ Partial Public Class arQuotationA401
         If condition Then
             ' All three cases use And, not AndAlso, so both phone checks are always evaluated. If
             ' neither phone passes, phones stays String.Empty.
-            flag = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171812) <> 0) = ResourceReader.ReadInt32(171816), 1, 0) = ResourceReader.ReadInt32(171820) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171824) <> 0) = ResourceReader.ReadInt32(171828), 1, 0) = ResourceReader.ReadInt32(171832)
+            flag = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171812) <> 0) = ResourceReader.ReadInt32(171816), 1, 0) = ResourceReader.ReadInt32(171820) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171824) <> 0) = ResourceReader.ReadInt32(171828), 1, 0) = ResourceReader.ReadInt32(171832)
             If flag Then
-                phones = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone1, StringTable2.GetString(295725), RecordStore.Defaults.Phone2)
+                phones = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone, StringTable2.GetString(295725), RecordStore.Defaults.Phone2)
             Else
                 ' Only the first phone is present. It gets its own label, and the second label is
                 ' dropped.
-                condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171836) <> 0) = ResourceReader.ReadInt32(171840), 1, 0) = ResourceReader.ReadInt32(171844) And SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171848) <> 0) = ResourceReader.ReadInt32(171852)
+                condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171836) <> 0) = ResourceReader.ReadInt32(171840), 1, 0) = ResourceReader.ReadInt32(171844) And SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171848) <> 0) = ResourceReader.ReadInt32(171852)
                 If condition Then
-                    phones = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone1)
+                    phones = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone)
                 Else
                     ' Only the second phone is present. It uses a separate label string, not the
                     ' one used in the two-phone case.
-                    condition = SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171856) <> 0) = ResourceReader.ReadInt32(171860) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171864) <> 0) = ResourceReader.ReadInt32(171868), 1, 0) = ResourceReader.ReadInt32(171872)
+                    condition = SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171856) <> 0) = ResourceReader.ReadInt32(171860) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171864) <> 0) = ResourceReader.ReadInt32(171868), 1, 0) = ResourceReader.ReadInt32(171872)
                     If condition Then phones = DayHolder.Invoke(StringTable2.GetString(295746), RecordStore.Defaults.Phone2)
                 End If
             End If
         Else
-            condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171876) <> 0) = ResourceReader.ReadInt32(171880), 1, 0) = ResourceReader.ReadInt32(171884) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171888) <> 0) = ResourceReader.ReadInt32(171892), 1, 0) = ResourceReader.ReadInt32(171896)
+            condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171876) <> 0) = ResourceReader.ReadInt32(171880), 1, 0) = ResourceReader.ReadInt32(171884) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171888) <> 0) = ResourceReader.ReadInt32(171892), 1, 0) = ResourceReader.ReadInt32(171896)
             If condition Then
-                phones = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone1, StringTable2.GetString(295780), RecordStore.Defaults.Phone2)
+                phones = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone, StringTable2.GetString(295780), RecordStore.Defaults.Phone2)
             Else
-                condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171900) <> 0) = ResourceReader.ReadInt32(171904), 1, 0) = ResourceReader.ReadInt32(171908) And SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171912) <> 0) = ResourceReader.ReadInt32(171916)
+                condition = If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171900) <> 0) = ResourceReader.ReadInt32(171904), 1, 0) = ResourceReader.ReadInt32(171908) And SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171912) <> 0) = ResourceReader.ReadInt32(171916)
                 If condition Then
-                    phones = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone1)
+                    phones = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone)
                 Else
-                    condition = SlotHolder106.Invoke(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(171920) <> 0) = ResourceReader.ReadInt32(171924) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171928) <> 0) = ResourceReader.ReadInt32(171932), 1, 0) = ResourceReader.ReadInt32(171936)
+                    condition = SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(171920) <> 0) = ResourceReader.ReadInt32(171924) And If(SlotHolder106.Invoke(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(171928) <> 0) = ResourceReader.ReadInt32(171932), 1, 0) = ResourceReader.ReadInt32(171936)
                     If condition Then phones = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Defaults.Phone2)
                 End If
             End If
@@ -206,7 +206,7 @@ Partial Public Class arQuotationA401
         ProtectedSelfHolder040.Run(txtCompanyFooter, DayHolder.Invoke("", RecordStore.Defaults.Activity))
 
         'Customer details
-        quotationForm = ReportContext.ActiveDocument.QuotationForm
+        quotationForm = ReportContext.ActiveDocument.QuotationDetail
         ' Customer fields are copied from the open quotation screen, not from stored data, so
         ' unsaved edits on that screen appear on the printout.
         ProtectedSelfHolder040.Run(txtAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtAddress))))
@@ -214,32 +214,32 @@ Partial Public Class arQuotationA401
         ProtectedSelfHolder040.Run(txtPostal, SelfHolder042.Invoke(Holder045.Run(quotationForm.txtPostal)))
         ' The phone is printed only when this test on the screen's phone text passes. Otherwise
         ' the box is set to an empty string.
-        condition = SlotHolder078.Invoke(PloverHolder.Run(quotationForm.txtPhone), ResourceReader.ReadInt32(172172), ResourceReader.ReadInt32(172176) <> 0)
+        condition = SlotHolder078.Invoke(PloverHolder.Run(quotationForm.txtTelephone), ResourceReader.ReadInt32(172172), ResourceReader.ReadInt32(172176) <> 0)
         If condition Then
-            ProtectedSelfHolder040.Run(txtPhoneNumber, SelfHolder042.Invoke(Holder045.Run(quotationForm.txtPhone)))
+            ProtectedSelfHolder040.Run(txtPhoneNumber, SelfHolder042.Invoke(Holder045.Run(quotationForm.txtTelephone)))
         Else
             ProtectedSelfHolder040.Run(txtPhoneNumber, "")
         End If
-        ProtectedSelfHolder040.Run(txtManName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtManName))))
-        ProtectedSelfHolder040.Run(txtVatNum, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtVatNum))))
+        ProtectedSelfHolder040.Run(txtManName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtEmployeeName))))
+        ProtectedSelfHolder040.Run(txtVatNum, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Run(quotationForm.txtCustomerTaxId))))
         ProtectedSelfHolder040.Run(txtTaxOffice, DayHolder.Invoke("", Holder045.Run(quotationForm.cmbTaxOffice)))
         ' The test is made on the manager name, but the text written comes from the screen's
         ' txtInfo. When the test fails, txtManager is not written at all.
-        condition = SlotHolder078.Invoke(PloverHolder.Run(quotationForm.txtManName), ResourceReader.ReadInt32(172180), ResourceReader.ReadInt32(172184) <> 0)
+        condition = SlotHolder078.Invoke(PloverHolder.Run(quotationForm.txtEmployeeName), ResourceReader.ReadInt32(172180), ResourceReader.ReadInt32(172184) <> 0)
         If condition Then ProtectedSelfHolder040.Run(txtManager, Holder045.Run(quotationForm.txtInfo))
-        ProtectedSelfHolder040.Run(txtBillToName, DayHolder.Invoke("", Holder045.Run(quotationForm.lblBillToName)))
-        ProtectedSelfHolder040.Run(txtFaxNumber, DayHolder.Invoke("", Holder045.Run(quotationForm.txtFax)))
+        ProtectedSelfHolder040.Run(txtBillToName, DayHolder.Invoke("", Holder045.Run(quotationForm.txtCustomerName)))
+        ProtectedSelfHolder040.Run(txtFaxNumber, DayHolder.Invoke("", Holder045.Run(quotationForm.txtFacsimile)))
 
         'Dates
-        ProtectedSelfHolder040.Run(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(172188), DateFormat))))
+        ProtectedSelfHolder040.Run(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDateQuotation)))), CType(ResourceReader.ReadInt32(172188), DateFormat))))
         ' The order date goes straight to formatting, skipping the chain that the quotation and
         ' delivery dates pass through. Each of the three dates takes its own DateFormat value.
         ProtectedSelfHolder040.Run(txtOrderDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Run(quotationForm.dtpOrderDate), CType(ResourceReader.ReadInt32(172192), DateFormat))))
-        ProtectedSelfHolder040.Run(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDeliveryDate)))), CType(ResourceReader.ReadInt32(172196), DateFormat))))
-        ProtectedSelfHolder040.Run(txtTerms, DayHolder.Invoke("", Holder045.Run(quotationForm.txtTerms)))
+        ProtectedSelfHolder040.Run(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDateDeliver)))), CType(ResourceReader.ReadInt32(172196), DateFormat))))
+        ProtectedSelfHolder040.Run(txtTerms, DayHolder.Invoke("", Holder045.Run(quotationForm.txtCondition)))
 
         'Visibility
-        condition = BoolConverter.Run(quotationForm.chkShowDeliveryDate)
+        condition = BoolConverter.Run(quotationForm.chkShowDateDeliver)
         ' Each tick box picks one of two stored flags for its field. Both flags are read, so
         ' swapping them reverses what the tick box does.
         If condition Then
@@ -247,7 +247,7 @@ Partial Public Class arQuotationA401
         Else
             Holder009.Run(txtDeliveryDate, ResourceReader.ReadInt32(172204) <> 0)
         End If
-        condition = BoolConverter.Run(quotationForm.chkShowQuotationDate)
+        condition = BoolConverter.Run(quotationForm.chkDateQuotation)
         If condition Then
             Holder009.Run(txtQuotationDate, ResourceReader.ReadInt32(172208) <> 0)
         Else

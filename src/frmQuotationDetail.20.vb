@@ -19,10 +19,10 @@ Partial Public Class frmQuotationDetail
         If txtQty.Text = "" Or Val(txtQty.Text) = Support.ResourceReader.ReadInt32(103840) Then txtQty.Text = CStr(Support.ResourceReader.ReadInt32(103844))
     End Sub
 
-    Private Sub MoveRowUp(sender As Object, e As EventArgs)
-        If dgvItem.RowCount = Support.ResourceReader.ReadInt32(103848) Then Exit Sub
+    Private Sub MoveRowUp(sender As Object, e As EventArgs) Handles btnMoveUp.Click, MoveUpButton.Click
+        If dgvData.RowCount = Support.ResourceReader.ReadInt32(103848) Then Exit Sub
         Try
-            With dgvItem
+            With dgvData
                 Dim rowIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103852)).RowIndex)
                 If rowIndex = Support.ResourceReader.ReadInt32(103856) Then Exit Sub
                 Dim columnIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103860)).ColumnIndex)
@@ -40,10 +40,10 @@ Partial Public Class frmQuotationDetail
         End Try
     End Sub
 
-    Private Sub MoveRowDown(sender As Object, e As EventArgs)
-        If dgvItem.RowCount = Support.ResourceReader.ReadInt32(103876) Then Exit Sub
+    Private Sub MoveRowDown(sender As Object, e As EventArgs) Handles btnMoveDown.Click, MoveDownButton.Click
+        If dgvData.RowCount = Support.ResourceReader.ReadInt32(103876) Then Exit Sub
         Try
-            With dgvItem
+            With dgvData
                 Dim rowIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103880)).RowIndex)
                 If rowIndex = .Rows.Count - Support.ResourceReader.ReadInt32(103884) Then Exit Sub
                 Dim columnIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103888)).ColumnIndex)
@@ -58,15 +58,15 @@ Partial Public Class frmQuotationDetail
         End Try
     End Sub
 
-    Private Sub OnTabSelectionChanged(sender As Object, e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs)
+    Private Sub OnTabSelectionChanged(sender As Object, e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs) Handles tabDataMain.SelectedTabChanged
         ' Tab indexes other than 0, 1 and 2 leave both indicators unchanged.
-        Select Case superTabControl.SelectedTabIndex
+        Select Case tabDataMain.SelectedTabIndex
             Case 0
-                busyIndicator.IsBusy = Support.ResourceReader.ReadInt32(103904) <> 0
-                busyIndicator3.IsBusy = Support.ResourceReader.ReadInt32(103908) <> 0
+                busyIndicator.IsRunning = Support.ResourceReader.ReadInt32(103904) <> 0
+                busyIndicator3.IsRunning = Support.ResourceReader.ReadInt32(103908) <> 0
             Case 1, 2
-                busyIndicator.IsBusy = Support.ResourceReader.ReadInt32(103912) <> 0
-                busyIndicator3.IsBusy = Support.ResourceReader.ReadInt32(103916) <> 0
+                busyIndicator.IsRunning = Support.ResourceReader.ReadInt32(103912) <> 0
+                busyIndicator3.IsRunning = Support.ResourceReader.ReadInt32(103916) <> 0
         End Select
     End Sub
 End Class

@@ -39,7 +39,7 @@ Partial Public Class frmQuotationMain
         _quotationTable.Columns.Add("HOPDT", GetType(Date))
 
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         ' Only the search query contains @Search, so the parameter is added only when a
         ' pattern was built.
         If searchPattern IsNot Nothing Then
@@ -66,16 +66,16 @@ Partial Public Class frmQuotationMain
         ' it, e.g. "Records: (125)".
         btnShowAll.Left = lblRecordCount.Left + lblRecordCount.Width + 6
 
-        gvQuotations.OptionsBehavior.Editable = False
+        QuotationGridView.OptionsBehavior.Editable = False
         ' No row is selected right after a reload.
-        btnEdit.Enabled = False
-        btnEdit.Enabled = False
-        btnDelete.Enabled = False
+        itemEdit.Enabled = False
+        itemEdit.Enabled = False
+        itemDelete.Enabled = False
 
         Return _quotationTable
     End Function
 
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 
@@ -103,12 +103,12 @@ Partial Public Class frmQuotationMain
 
     End Sub
 
-    Private Sub SaveQuotation(sender As Object, e As EventArgs)
+    Private Sub SaveQuotation(sender As Object, e As EventArgs) Handles ButtonItem1.Click
         If AppFlags.IsQuietMode Then
             DatabaseModule.SqlText = "Select Count(ID) From QOTHD"
             ' Blocks only when more than 10 exist; with exactly 10, an 11th can still be
             ' started.
-            If _database.Exec_Count(DatabaseModule.SqlText) > 10 Then
+            If _database.CheckDuplicateID(DatabaseModule.SqlText) > 10 Then
                 MessageBox.Show("The number of quotations allowed in this edition has been reached.", "Quotation", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return
             End If
