@@ -6,10 +6,6 @@ Partial Public Class arReceiptForm5Layer
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub BuildReportLayout()
-        ' The ResourceManager looks up the .resx embedded under this type's full name, so renaming
-        ' the class or its namespace without the resource file breaks every GetString call below.
-        ' A missing key returns Nothing, and a missing resource file throws when first read.
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(arReceiptForm5Layer))
         Me.PageHeader = New DataDynamics.ActiveReports.PageHeader()
         Me.txtManagerName_5 = New DataDynamics.ActiveReports.TextBox()
         Me.txtCustTrn_5 = New DataDynamics.ActiveReports.TextBox()
@@ -325,7 +321,6 @@ Partial Public Class arReceiptForm5Layer
         Me.txtLQty_5.Name = "txtLQty_5"
         ' The quantity format string lives in the resource file under "txtLQty_5.OutputFormat".
         ' Renaming the control means renaming this key too, or the column prints unformatted.
-        Me.txtLQty_5.OutputFormat = resources.GetString("txtLQty_5.OutputFormat")
         Me.txtLQty_5.Style = "font-family: Times New Roman; text-align: right; font-size: 10pt; "
         Me.txtLQty_5.Text = "qty"
         ' All detail controls start at Top 0.04166667 with height 0.2, so a row's controls reach
@@ -338,7 +333,6 @@ Partial Public Class arReceiptForm5Layer
         Me.txtLCode_5.Height = 0.2!
         Me.txtLCode_5.Left = 0.0625!
         Me.txtLCode_5.Name = "txtLCode_5"
-        Me.txtLCode_5.OutputFormat = resources.GetString("txtLCode_5.OutputFormat")
         Me.txtLCode_5.Style = "font-family: Times New Roman; text-align: left; font-size: 10pt; "
         Me.txtLCode_5.Text = "1234"
         Me.txtLCode_5.Top = 0.04166667!
@@ -393,7 +387,6 @@ Partial Public Class arReceiptForm5Layer
         ' description column (0.5729 to 3.0) if it is ever shown.
         Me.txtLDisc_5.MultiLine = False
         Me.txtLDisc_5.Name = "txtLDisc_5"
-        Me.txtLDisc_5.OutputFormat = resources.GetString("txtLDisc_5.OutputFormat")
         Me.txtLDisc_5.Style = "font-family: Times New Roman; text-align: right; font-size: 10pt; "
         Me.txtLDisc_5.Text = "txtLDisc_5"
         Me.txtLDisc_5.Top = 0.04166667!
@@ -433,7 +426,6 @@ Partial Public Class arReceiptForm5Layer
         Me.txtTotal_5.Height = 0.2!
         Me.txtTotal_5.Left = 2.0!
         Me.txtTotal_5.Name = "txtTotal_5"
-        Me.txtTotal_5.OutputFormat = resources.GetString("txtTotal_5.OutputFormat")
         Me.txtTotal_5.Style = "text-align: right; font-family: Times New Roman; font-size: 10pt; "
         Me.txtTotal_5.Text = "txtTotal_5"
         Me.txtTotal_5.Top = 2.04375!
@@ -534,6 +526,310 @@ Partial Public Class arReceiptForm5Layer
         ' PrintWidth is the usable band width in inches. For example, the footer grid ends at 3.0
         ' and the header controls end near 3.53, both inside 3.58.
         Me.PrintWidth = 3.58!
+        Me.DetailTextBox01 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox02 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox03 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox04 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox05 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox06 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox07 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox08 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox09 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox10 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox11 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox12 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox13 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox14 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox15 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox16 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox17 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox18 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox19 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox20 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox22 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox23 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox24 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox25 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox26 = New DataDynamics.ActiveReports.TextBox()
+        Me.DetailTextBox27 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCompanyAddress = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTaxNumber = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCustomerName = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCustomerAddress = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCustomerCity = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCustomerState = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCustomerAddress2 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCustomerPhone = New DataDynamics.ActiveReports.TextBox()
+        Me.txtReference = New DataDynamics.ActiveReports.TextBox()
+        Me.txtInvoiceDate = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDueDate = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
+        Me.txtNetAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtVat = New DataDynamics.ActiveReports.TextBox()
+        Me.txtGrandTotal = New DataDynamics.ActiveReports.TextBox()
+        Me.txtGrandTotalLocal = New DataDynamics.ActiveReports.TextBox()
+        Me.txtNote = New DataDynamics.ActiveReports.TextBox()
+        Me.picSignature = New DataDynamics.ActiveReports.Picture()
+        Me.picLogo = New DataDynamics.ActiveReports.Picture()
+        Me.txtInvoiceNo = New DataDynamics.ActiveReports.TextBox()
+        Me.txtSubTotal = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtSpecialDiscount = New DataDynamics.ActiveReports.TextBox()
+        '
+        'PageHeader: the controls that the code fills
+        '
+        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.DetailTextBox01, Me.DetailTextBox02, Me.DetailTextBox03, Me.DetailTextBox04, Me.DetailTextBox05, Me.DetailTextBox06, Me.DetailTextBox07, Me.DetailTextBox08, Me.DetailTextBox09, Me.DetailTextBox10, Me.DetailTextBox11, Me.DetailTextBox12, Me.DetailTextBox13, Me.DetailTextBox14, Me.DetailTextBox15, Me.DetailTextBox16, Me.DetailTextBox17, Me.DetailTextBox18, Me.DetailTextBox19, Me.DetailTextBox20, Me.DetailTextBox22, Me.DetailTextBox23, Me.DetailTextBox24, Me.DetailTextBox25, Me.DetailTextBox26, Me.DetailTextBox27, Me.txtCompanyAddress, Me.txtTaxNumber, Me.txtCustomerName, Me.txtCustomerAddress, Me.txtCustomerCity, Me.txtCustomerState, Me.txtCustomerAddress2, Me.txtCustomerPhone, Me.txtReference, Me.txtInvoiceDate, Me.txtDueDate, Me.txtCompanyName})
+        Me.PageHeader.Height = 3.29!
+        Me.DetailTextBox01.Name = "DetailTextBox01"
+        Me.DetailTextBox01.Left = 0.00!
+        Me.DetailTextBox01.Top = 0.04!
+        Me.DetailTextBox01.Width = 2.40!
+        Me.DetailTextBox01.Height = 0.20!
+        Me.DetailTextBox02.Name = "DetailTextBox02"
+        Me.DetailTextBox02.Left = 2.50!
+        Me.DetailTextBox02.Top = 0.04!
+        Me.DetailTextBox02.Width = 2.40!
+        Me.DetailTextBox02.Height = 0.20!
+        Me.DetailTextBox03.Name = "DetailTextBox03"
+        Me.DetailTextBox03.Left = 5.00!
+        Me.DetailTextBox03.Top = 0.04!
+        Me.DetailTextBox03.Width = 2.40!
+        Me.DetailTextBox03.Height = 0.20!
+        Me.DetailTextBox04.Name = "DetailTextBox04"
+        Me.DetailTextBox04.Left = 0.00!
+        Me.DetailTextBox04.Top = 0.29!
+        Me.DetailTextBox04.Width = 2.40!
+        Me.DetailTextBox04.Height = 0.20!
+        Me.DetailTextBox05.Name = "DetailTextBox05"
+        Me.DetailTextBox05.Left = 2.50!
+        Me.DetailTextBox05.Top = 0.29!
+        Me.DetailTextBox05.Width = 2.40!
+        Me.DetailTextBox05.Height = 0.20!
+        Me.DetailTextBox06.Name = "DetailTextBox06"
+        Me.DetailTextBox06.Left = 5.00!
+        Me.DetailTextBox06.Top = 0.29!
+        Me.DetailTextBox06.Width = 2.40!
+        Me.DetailTextBox06.Height = 0.20!
+        Me.DetailTextBox07.Name = "DetailTextBox07"
+        Me.DetailTextBox07.Left = 0.00!
+        Me.DetailTextBox07.Top = 0.54!
+        Me.DetailTextBox07.Width = 2.40!
+        Me.DetailTextBox07.Height = 0.20!
+        Me.DetailTextBox08.Name = "DetailTextBox08"
+        Me.DetailTextBox08.Left = 2.50!
+        Me.DetailTextBox08.Top = 0.54!
+        Me.DetailTextBox08.Width = 2.40!
+        Me.DetailTextBox08.Height = 0.20!
+        Me.DetailTextBox09.Name = "DetailTextBox09"
+        Me.DetailTextBox09.Left = 5.00!
+        Me.DetailTextBox09.Top = 0.54!
+        Me.DetailTextBox09.Width = 2.40!
+        Me.DetailTextBox09.Height = 0.20!
+        Me.DetailTextBox10.Name = "DetailTextBox10"
+        Me.DetailTextBox10.Left = 0.00!
+        Me.DetailTextBox10.Top = 0.79!
+        Me.DetailTextBox10.Width = 2.40!
+        Me.DetailTextBox10.Height = 0.20!
+        Me.DetailTextBox11.Name = "DetailTextBox11"
+        Me.DetailTextBox11.Left = 2.50!
+        Me.DetailTextBox11.Top = 0.79!
+        Me.DetailTextBox11.Width = 2.40!
+        Me.DetailTextBox11.Height = 0.20!
+        Me.DetailTextBox12.Name = "DetailTextBox12"
+        Me.DetailTextBox12.Left = 5.00!
+        Me.DetailTextBox12.Top = 0.79!
+        Me.DetailTextBox12.Width = 2.40!
+        Me.DetailTextBox12.Height = 0.20!
+        Me.DetailTextBox13.Name = "DetailTextBox13"
+        Me.DetailTextBox13.Left = 0.00!
+        Me.DetailTextBox13.Top = 1.04!
+        Me.DetailTextBox13.Width = 2.40!
+        Me.DetailTextBox13.Height = 0.20!
+        Me.DetailTextBox14.Name = "DetailTextBox14"
+        Me.DetailTextBox14.Left = 2.50!
+        Me.DetailTextBox14.Top = 1.04!
+        Me.DetailTextBox14.Width = 2.40!
+        Me.DetailTextBox14.Height = 0.20!
+        Me.DetailTextBox15.Name = "DetailTextBox15"
+        Me.DetailTextBox15.Left = 5.00!
+        Me.DetailTextBox15.Top = 1.04!
+        Me.DetailTextBox15.Width = 2.40!
+        Me.DetailTextBox15.Height = 0.20!
+        Me.DetailTextBox16.Name = "DetailTextBox16"
+        Me.DetailTextBox16.Left = 0.00!
+        Me.DetailTextBox16.Top = 1.29!
+        Me.DetailTextBox16.Width = 2.40!
+        Me.DetailTextBox16.Height = 0.20!
+        Me.DetailTextBox17.Name = "DetailTextBox17"
+        Me.DetailTextBox17.Left = 2.50!
+        Me.DetailTextBox17.Top = 1.29!
+        Me.DetailTextBox17.Width = 2.40!
+        Me.DetailTextBox17.Height = 0.20!
+        Me.DetailTextBox18.Name = "DetailTextBox18"
+        Me.DetailTextBox18.Left = 5.00!
+        Me.DetailTextBox18.Top = 1.29!
+        Me.DetailTextBox18.Width = 2.40!
+        Me.DetailTextBox18.Height = 0.20!
+        Me.DetailTextBox19.Name = "DetailTextBox19"
+        Me.DetailTextBox19.Left = 0.00!
+        Me.DetailTextBox19.Top = 1.54!
+        Me.DetailTextBox19.Width = 2.40!
+        Me.DetailTextBox19.Height = 0.20!
+        Me.DetailTextBox20.Name = "DetailTextBox20"
+        Me.DetailTextBox20.Left = 2.50!
+        Me.DetailTextBox20.Top = 1.54!
+        Me.DetailTextBox20.Width = 2.40!
+        Me.DetailTextBox20.Height = 0.20!
+        Me.DetailTextBox22.Name = "DetailTextBox22"
+        Me.DetailTextBox22.Left = 5.00!
+        Me.DetailTextBox22.Top = 1.54!
+        Me.DetailTextBox22.Width = 2.40!
+        Me.DetailTextBox22.Height = 0.20!
+        Me.DetailTextBox23.Name = "DetailTextBox23"
+        Me.DetailTextBox23.Left = 0.00!
+        Me.DetailTextBox23.Top = 1.79!
+        Me.DetailTextBox23.Width = 2.40!
+        Me.DetailTextBox23.Height = 0.20!
+        Me.DetailTextBox24.Name = "DetailTextBox24"
+        Me.DetailTextBox24.Left = 2.50!
+        Me.DetailTextBox24.Top = 1.79!
+        Me.DetailTextBox24.Width = 2.40!
+        Me.DetailTextBox24.Height = 0.20!
+        Me.DetailTextBox25.Name = "DetailTextBox25"
+        Me.DetailTextBox25.Left = 5.00!
+        Me.DetailTextBox25.Top = 1.79!
+        Me.DetailTextBox25.Width = 2.40!
+        Me.DetailTextBox25.Height = 0.20!
+        Me.DetailTextBox26.Name = "DetailTextBox26"
+        Me.DetailTextBox26.Left = 0.00!
+        Me.DetailTextBox26.Top = 2.04!
+        Me.DetailTextBox26.Width = 2.40!
+        Me.DetailTextBox26.Height = 0.20!
+        Me.DetailTextBox27.Name = "DetailTextBox27"
+        Me.DetailTextBox27.Left = 2.50!
+        Me.DetailTextBox27.Top = 2.04!
+        Me.DetailTextBox27.Width = 2.40!
+        Me.DetailTextBox27.Height = 0.20!
+        Me.txtCompanyAddress.Name = "txtCompanyAddress"
+        Me.txtCompanyAddress.Left = 5.00!
+        Me.txtCompanyAddress.Top = 2.04!
+        Me.txtCompanyAddress.Width = 2.40!
+        Me.txtCompanyAddress.Height = 0.20!
+        Me.txtTaxNumber.Name = "txtTaxNumber"
+        Me.txtTaxNumber.Left = 0.00!
+        Me.txtTaxNumber.Top = 2.29!
+        Me.txtTaxNumber.Width = 2.40!
+        Me.txtTaxNumber.Height = 0.20!
+        Me.txtCustomerName.Name = "txtCustomerName"
+        Me.txtCustomerName.Left = 2.50!
+        Me.txtCustomerName.Top = 2.29!
+        Me.txtCustomerName.Width = 2.40!
+        Me.txtCustomerName.Height = 0.20!
+        Me.txtCustomerAddress.Name = "txtCustomerAddress"
+        Me.txtCustomerAddress.Left = 5.00!
+        Me.txtCustomerAddress.Top = 2.29!
+        Me.txtCustomerAddress.Width = 2.40!
+        Me.txtCustomerAddress.Height = 0.20!
+        Me.txtCustomerCity.Name = "txtCustomerCity"
+        Me.txtCustomerCity.Left = 0.00!
+        Me.txtCustomerCity.Top = 2.54!
+        Me.txtCustomerCity.Width = 2.40!
+        Me.txtCustomerCity.Height = 0.20!
+        Me.txtCustomerState.Name = "txtCustomerState"
+        Me.txtCustomerState.Left = 2.50!
+        Me.txtCustomerState.Top = 2.54!
+        Me.txtCustomerState.Width = 2.40!
+        Me.txtCustomerState.Height = 0.20!
+        Me.txtCustomerAddress2.Name = "txtCustomerAddress2"
+        Me.txtCustomerAddress2.Left = 5.00!
+        Me.txtCustomerAddress2.Top = 2.54!
+        Me.txtCustomerAddress2.Width = 2.40!
+        Me.txtCustomerAddress2.Height = 0.20!
+        Me.txtCustomerPhone.Name = "txtCustomerPhone"
+        Me.txtCustomerPhone.Left = 0.00!
+        Me.txtCustomerPhone.Top = 2.79!
+        Me.txtCustomerPhone.Width = 2.40!
+        Me.txtCustomerPhone.Height = 0.20!
+        Me.txtReference.Name = "txtReference"
+        Me.txtReference.Left = 2.50!
+        Me.txtReference.Top = 2.79!
+        Me.txtReference.Width = 2.40!
+        Me.txtReference.Height = 0.20!
+        Me.txtInvoiceDate.Name = "txtInvoiceDate"
+        Me.txtInvoiceDate.Left = 5.00!
+        Me.txtInvoiceDate.Top = 2.79!
+        Me.txtInvoiceDate.Width = 2.40!
+        Me.txtInvoiceDate.Height = 0.20!
+        Me.txtDueDate.Name = "txtDueDate"
+        Me.txtDueDate.Left = 0.00!
+        Me.txtDueDate.Top = 3.04!
+        Me.txtDueDate.Width = 2.40!
+        Me.txtDueDate.Height = 0.20!
+        Me.txtCompanyName.Name = "txtCompanyName"
+        Me.txtCompanyName.Left = 2.50!
+        Me.txtCompanyName.Top = 3.04!
+        Me.txtCompanyName.Width = 2.40!
+        Me.txtCompanyName.Height = 0.20!
+        '
+        'Detail: the controls that the code fills
+        '
+        Me.Detail.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtNetAmount, Me.txtVat, Me.txtGrandTotal, Me.txtGrandTotalLocal, Me.txtNote, Me.picSignature, Me.picLogo, Me.txtInvoiceNo, Me.txtSubTotal, Me.txtDiscount, Me.txtSpecialDiscount})
+        Me.Detail.Height = 1.20!
+        Me.txtNetAmount.Name = "txtNetAmount"
+        Me.txtNetAmount.Left = 0.00!
+        Me.txtNetAmount.Top = 0.20!
+        Me.txtNetAmount.Width = 2.40!
+        Me.txtNetAmount.Height = 0.20!
+        Me.txtVat.Name = "txtVat"
+        Me.txtVat.Left = 2.50!
+        Me.txtVat.Top = 0.20!
+        Me.txtVat.Width = 2.40!
+        Me.txtVat.Height = 0.20!
+        Me.txtGrandTotal.Name = "txtGrandTotal"
+        Me.txtGrandTotal.Left = 5.00!
+        Me.txtGrandTotal.Top = 0.20!
+        Me.txtGrandTotal.Width = 2.40!
+        Me.txtGrandTotal.Height = 0.20!
+        Me.txtGrandTotalLocal.Name = "txtGrandTotalLocal"
+        Me.txtGrandTotalLocal.Left = 0.00!
+        Me.txtGrandTotalLocal.Top = 0.45!
+        Me.txtGrandTotalLocal.Width = 2.40!
+        Me.txtGrandTotalLocal.Height = 0.20!
+        Me.txtNote.Name = "txtNote"
+        Me.txtNote.Left = 2.50!
+        Me.txtNote.Top = 0.45!
+        Me.txtNote.Width = 2.40!
+        Me.txtNote.Height = 0.20!
+        Me.picSignature.Name = "picSignature"
+        Me.picSignature.Left = 5.00!
+        Me.picSignature.Top = 0.45!
+        Me.picSignature.Width = 2.40!
+        Me.picSignature.Height = 0.20!
+        Me.picLogo.Name = "picLogo"
+        Me.picLogo.Left = 0.00!
+        Me.picLogo.Top = 0.70!
+        Me.picLogo.Width = 2.40!
+        Me.picLogo.Height = 0.20!
+        Me.txtInvoiceNo.Name = "txtInvoiceNo"
+        Me.txtInvoiceNo.Left = 2.50!
+        Me.txtInvoiceNo.Top = 0.70!
+        Me.txtInvoiceNo.Width = 2.40!
+        Me.txtInvoiceNo.Height = 0.20!
+        Me.txtSubTotal.Name = "txtSubTotal"
+        Me.txtSubTotal.Left = 5.00!
+        Me.txtSubTotal.Top = 0.70!
+        Me.txtSubTotal.Width = 2.40!
+        Me.txtSubTotal.Height = 0.20!
+        Me.txtDiscount.Name = "txtDiscount"
+        Me.txtDiscount.Left = 0.00!
+        Me.txtDiscount.Top = 0.95!
+        Me.txtDiscount.Width = 2.40!
+        Me.txtDiscount.Height = 0.20!
+        Me.txtSpecialDiscount.Name = "txtSpecialDiscount"
+        Me.txtSpecialDiscount.Left = 2.50!
+        Me.txtSpecialDiscount.Top = 0.95!
+        Me.txtSpecialDiscount.Width = 2.40!
+        Me.txtSpecialDiscount.Height = 0.20!
         ' The order of Sections.Add is the order the bands render: header, then one Detail per
         ' data row, then footer.
         Me.Sections.Add(Me.PageHeader)
@@ -586,4 +882,62 @@ Partial Public Class arReceiptForm5Layer
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
+    Friend WithEvents txtManagerName_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustTrn_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustName_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Picture4 As DataDynamics.ActiveReports.Picture
+    Friend WithEvents Label15_5 As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtCustAdd1_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtComName1_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtContactTel_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtContactName_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDiscount_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLTotMinusTax_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDelAdd2_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustTel_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Label12_5 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label14_5 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label13_5 As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtTrDate_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReceiptNum_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLDescription_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLTot_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLPrice_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLNum_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLDisc_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLQty_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLCode_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTotal_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtPaid_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtBalance_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCash_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtChange_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Picture1 As DataDynamics.ActiveReports.Picture
+    Friend WithEvents txtFooterNote_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Picture2 As DataDynamics.ActiveReports.Picture
+    Friend WithEvents txtNet_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTax_5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtNetAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtVat As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtGrandTotal As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtGrandTotalLocal As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtNote As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents picSignature As DataDynamics.ActiveReports.Picture
+    Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
+    Friend WithEvents txtInvoiceNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSubTotal As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDiscount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSpecialDiscount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCompanyAddress As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTaxNumber As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustomerName As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustomerAddress As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustomerCity As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustomerState As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustomerAddress2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCustomerPhone As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReference As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtInvoiceDate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDueDate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
 End Class

@@ -44,7 +44,7 @@ Partial Public Class arReceiptForm5Layer
     ''' Runs once per record fetch. The counter grows by a stored step each time, and data ends as
     ''' soon as it passes the limit read from RecordLimitBox, which caps how many records print.
     ''' </summary>
-    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _recordIndex = _recordIndex + Support.ConstantTable.ReadInt32(221264)
         ' The comparison is strict, so a record whose count equals the limit still prints.
         If _recordIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.PrintOptionsForm.RecordLimitBox) Then
@@ -61,7 +61,7 @@ Partial Public Class arReceiptForm5Layer
     ''' Runs each time the section formats. The counter either restarts at a stored value or
     ''' advances by a stored step, depending on how it compares to a stored bound.
     ''' </summary>
-    Private Sub HandleSectionFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleSectionFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         If If(_instanceCount < Support.ConstantTable.ReadInt32(221276), 1, 0) = Support.ConstantTable.ReadInt32(221280) Then
             _instanceCount = Support.ConstantTable.ReadInt32(221284)
         Else
@@ -72,7 +72,7 @@ Partial Public Class arReceiptForm5Layer
     ''' <summary>
     ''' Page settings are applied here, before any section renders, so every page uses them.
     ''' </summary>
-    Private Sub HandleReportStart(ByVal sender As System.Object, ByVal eArgs As System.EventArgs)
+    Private Sub HandleReportStart(ByVal sender As System.Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Left = CmToInch(Support.ConstantTable.ReadSingle(221292))
             .Margins.Right = Support.ConstantTable.ReadSingle(221296)
@@ -123,10 +123,10 @@ Partial Public Class arReceiptForm5Layer
 
         ' Each margin control is enabled when its stored value is nonzero.
         With Support.ReportContext.ActiveDocument.frmSetMargin
-            .MarginControl1.Enabled = Support.ConstantTable.ReadInt32(221336) <> 0
-            .MarginControl2.Enabled = Support.ConstantTable.ReadInt32(221340) <> 0
-            .MarginControl3.Enabled = Support.ConstantTable.ReadInt32(221344) <> 0
-            .MarginControl4.Enabled = Support.ConstantTable.ReadInt32(221348) <> 0
+            .Top5Layer1Input.Enabled = Support.ConstantTable.ReadInt32(221336) <> 0
+            .Top5Layer2Input.Enabled = Support.ConstantTable.ReadInt32(221340) <> 0
+            .Top6Layer1Input.Enabled = Support.ConstantTable.ReadInt32(221344) <> 0
+            .Top6Layer2Input.Enabled = Support.ConstantTable.ReadInt32(221348) <> 0
         End With
     End Sub
 

@@ -14,7 +14,7 @@ Partial Public Class arReceiptForm5Layer
     ''' Fills the totals fields from the open invoice form; a blank invoice number leaves every
     ''' field empty and skips the images and the margin shift.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         If txtInvoiceNo.Text = "" Then
             With frmInvoiceDetail
                 txtSubTotal.Text = ""

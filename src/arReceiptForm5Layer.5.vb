@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptForm5Layer
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub BindInvoiceDetailFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BindInvoiceDetailFields(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         Dim phoneLine, contactLine As String
         Dim parts As String()
         Dim invoiceDetail As frmInvoiceDetail

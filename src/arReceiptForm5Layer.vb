@@ -9,9 +9,9 @@ Partial Public Class arReceiptForm5Layer
     ''' WithEvents lets Handles clauses in this class bind to section events; the sections are
     ''' Private, while the controls below are Friend so other code in this assembly can fill them.
     ''' </summary>
-    Private WithEvents PageHeader1 As DataDynamics.ActiveReports.PageHeader
-    Private WithEvents Detail1 As DataDynamics.ActiveReports.Detail
-    Private WithEvents PageFooter1 As DataDynamics.ActiveReports.PageFooter
+    Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+    Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter
     Friend WithEvents txtTaxIdBox As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAddressBox As DataDynamics.ActiveReports.TextBox
     Friend WithEvents imgLogo As DataDynamics.ActiveReports.Picture

@@ -9,11 +9,11 @@ Partial Public Class arReceiptForm6Layer
     ''' Fills the detail fields from item grid row _rowCount. Each call reads one row and then moves
     ''' _rowCount on, so the fields always match the row being printed.
     ''' </summary>
-    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 
         ProtectedSelfHolder040.Invoke(Me.txtNo, DayHolder.Call(SelfHolder007.Call(_pageIndex), StringTable2.GetString(3425)))
 
-        With ReportContext.ActiveDocument.InvoiceForm
+        With ReportContext.ActiveDocument.InvoiceDetail
             If BoolConverter.Invoke(.IsLayerMode) Then
                 ProtectedSelfHolder040.Invoke(Me.txtDesc, InstanceHolder095.Call(SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222872))))), StringTable2.GetString(69588), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222876)))))))
             Else
@@ -29,12 +29,12 @@ Partial Public Class arReceiptForm6Layer
             ProtectedSelfHolder040.Invoke(Me.txtQuantity, InstanceHolder095.Call(SlotHolder026.Call(MemoryPool.Call(LedgerHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222904))))), StringTable2.GetString(9062)), StringTable2.GetString(69588), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222908)))))))
         End With
 
-        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.ShowPrices) Then
+        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.ShowPrices) Then
 
-            With ReportContext.ActiveDocument.InvoiceForm
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ProtectedSelfHolder040.Invoke(Me.txtPrice, SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222912)))), StringTable2.GetString(9062)))
 
-                If BatchHolder2.Invoke(ReportContext.ActiveDocument.InvoiceForm.ShowDiscount) Then
+                If BatchHolder2.Invoke(ReportContext.ActiveDocument.InvoiceDetail.ShowDiscount) Then
                     ProtectedSelfHolder040.Invoke(Me.txtDiscount, SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222916)))), StringTable2.GetString(9062)))
                 Else
                     ProtectedSelfHolder040.Invoke(Me.txtDiscount, SharedHolder062.Call(DogwoodHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222920))), StringTable2.GetString(10647))))
@@ -51,7 +51,7 @@ Partial Public Class arReceiptForm6Layer
 
             ' When prices are hidden, all three money fields get the form's blank value. Otherwise
             ' they would keep the previous row's figures.
-            With ReportContext.ActiveDocument.InvoiceForm
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ProtectedSelfHolder040.Invoke(Me.txtPrice, Holder045.Invoke(.BlankValue))
                 ProtectedSelfHolder040.Invoke(Me.txtDiscount, Holder045.Invoke(.BlankValue))
                 ProtectedSelfHolder040.Invoke(Me.txtTotal, Holder045.Invoke(.BlankValue))

@@ -4,7 +4,7 @@ Partial Public Class arReceiptForm6Layer
     Inherits DataDynamics.ActiveReports.ActiveReport
 
 #Region "PageFooter_Format"
-    Private Sub OnPageFooterFormat(sender As Object, e As EventArgs)
+    Private Sub OnPageFooterFormat(sender As Object, e As EventArgs) Handles PageFooter.Format
         Dim frmOwner As frmInvoiceDetail
         Dim frmMargin As frmSetMargin
 

@@ -25,7 +25,7 @@ Partial Public Class arReceiptForm6Layer
 	''' This fills the receipt header each time the detail section is formatted. It reads the
 	''' company profile from RecordStore.Product and the entry values from the open invoice form.
 	''' </summary>
-	Private Sub FormatDetailSection(sender As Object, e As EventArgs)
+	Private Sub FormatDetailSection(sender As Object, e As EventArgs) Handles Detail.Format
 		Dim strPhone As String, strEmail As String
 		Dim strParts As String()
 		Dim frmInvoice As frmInvoiceDetail
@@ -37,7 +37,7 @@ Partial Public Class arReceiptForm6Layer
 		' txtHeading, txtAddress and txtCaption from its own stored values. A layout change must
 		' therefore be repeated in every branch.
 		If blnCheck Then
-			blnResult = BoolConverter.Apply(ReportContext.ActiveDocument.Invoice.chkPrintLogo)
+			blnResult = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkPrintLogo)
 			If blnResult Then
 				InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
 				Holder009.Apply(picLogo, ResourceReader.ReadInt32(222968) <> 0)
@@ -213,10 +213,10 @@ Partial Public Class arReceiptForm6Layer
 		' logo branches.
 		ProtectedSelfHolder040.Apply(txtCaptionValue, DayHolder.Invoke("", RecordStore.Product.TaxNumber))
 
-		' Every read below goes through frmInvoice. ReportContext.ActiveDocument.Invoice must not
+		' Every read below goes through frmInvoice. ReportContext.ActiveDocument.InvoiceDetail must not
 		' be Nothing when this section formats, or the first member access throws
 		' NullReferenceException.
-		frmInvoice = ReportContext.ActiveDocument.Invoice
+		frmInvoice = ReportContext.ActiveDocument.InvoiceDetail
 		ProtectedSelfHolder040.Apply(txtNumber, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtNumber)))
 		ProtectedSelfHolder040.Apply(txtParty, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtParty))))
 		ProtectedSelfHolder040.Apply(txtPartyDetail, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtPartyDetail))))

@@ -52,4 +52,16 @@ Partial Public Class arReceiptForm6Layer
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         MyBase.Dispose(disposing)
     End Sub
+    Friend WithEvents txtNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDesc As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDiscount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtFooterOption As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSubTotal As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtAfterDiscount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSpecialDiscount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtVatAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtGrandTotal As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtGrandTotalText As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents picSignature As DataDynamics.ActiveReports.Picture
 End Class

@@ -43,7 +43,7 @@ Partial Public Class arReceiptForm6Layer
 
 #End Region
 
-    Private Sub FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
         ' _pageIndex is a field, so this count keeps growing across every FetchData call on this
         ' report instance.
         _pageIndex = _pageIndex + ResourceReader.ReadInt32(222784)
@@ -57,7 +57,7 @@ Partial Public Class arReceiptForm6Layer
         End If
     End Sub
 
-    Private Sub ToggleAlternateRow(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub ToggleAlternateRow(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Detail.Format
         ' The comparison yields 1 or 0 and tests that flag against a stored value. One branch
         ' resets the counter and the other advances it, so _instanceCount cycles instead of
         ' growing without bound.
@@ -68,7 +68,7 @@ Partial Public Class arReceiptForm6Layer
         End If
     End Sub
 
-    Private Sub InitializePageAndClearFields(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub InitializePageAndClearFields(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         'LAYOUT DECLARAIONS-START
         Dim settings As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
         FlightHolder.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222812)))
@@ -120,10 +120,10 @@ Partial Public Class arReceiptForm6Layer
         ' The margin form comes from the active document. These calls change that shared form's
         ' controls, and the change outlasts this report.
         Dim marginForm As frmSetMargin = ReportContext.ActiveDocument.frmSetMargin
-        Holder029.Invoke(marginForm.MarginControl1, CBool(ResourceReader.ReadInt32(222856)))
-        Holder029.Invoke(marginForm.MarginControl2, CBool(ResourceReader.ReadInt32(222860)))
-        Holder029.Invoke(marginForm.MarginControl3, CBool(ResourceReader.ReadInt32(222864)))
-        Holder029.Invoke(marginForm.MarginControl4, CBool(ResourceReader.ReadInt32(222868)))
+        Holder029.Invoke(marginForm.Top5Layer1Input, CBool(ResourceReader.ReadInt32(222856)))
+        Holder029.Invoke(marginForm.Top5Layer2Input, CBool(ResourceReader.ReadInt32(222860)))
+        Holder029.Invoke(marginForm.Top6Layer1Input, CBool(ResourceReader.ReadInt32(222864)))
+        Holder029.Invoke(marginForm.Top6Layer2Input, CBool(ResourceReader.ReadInt32(222868)))
         'LAYOUT DECLARAIONS-END
     End Sub
 End Class

@@ -5,33 +5,33 @@ Partial Public Class arReceiptNormal
 
     ''' <summary>
     ''' Fills the receipt fields from the form reached through
-    ''' ReportContext.ActiveDocument.InvoiceForm, so that form must be open. If ActiveDocument or
+    ''' ReportContext.ActiveDocument.InvoiceDetail, so that form must be open. If ActiveDocument or
     ''' InvoiceForm is Nothing, the first access throws NullReferenceException. A field that no
     ''' taken branch reaches keeps its earlier content. sender and e are not read.
     ''' </summary>
-    Private Sub PopulateReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PopulateReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim addressSuffix, contactText As String
         Dim parts As String()
         Dim invoiceForm As frmInvoiceDetail
 
         'receipt title
-        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkUseCustomTitle), 1, 0) = ResourceReader.ReadInt32(225456)
+        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkUseCustomTitle), 1, 0) = ResourceReader.ReadInt32(225456)
         ' Only receipt types 0 and 1 are handled; any other type leaves txtReceiptTitle with its
         ' layout text. In the second branch, both types take the same custom title from
         ' txtCustomTitle.
         If flag Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboReceiptType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
                 Case 0
                     TextSetter.Invoke(txtReceiptTitle, StringTable2.GetString(61831))
                 Case 1
                     TextSetter.Invoke(txtReceiptTitle, StringTable2.GetString(327282))
             End Select
         Else
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboReceiptType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
                 Case 0
-                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                 Case 1
-                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
             End Select
         End If
 
@@ -44,7 +44,7 @@ Partial Public Class arReceiptNormal
         ' values only on these fallback paths. When the stored logo is shown, they keep their
         ' layout values.
         If flag Then
-            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkShowLogo)
+            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If condition Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(225460) <> 0)
@@ -82,7 +82,7 @@ Partial Public Class arReceiptNormal
         End If
 
         'customer info
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboLayout)
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboLayout)
             ' Layouts 0 and 2 may fill txtCustomerInfo, while layouts 1 and 3 only pass it to
             ' Holder009. Any other layout leaves the field untouched.
             Case 0, 2
@@ -90,12 +90,12 @@ Partial Public Class arReceiptNormal
                 ' _alternationFlag, together with a test on each box, decides between
                 ' txtCustomerInfo1 and txtCustomerInfo2. When neither condition holds,
                 ' txtCustomerInfo keeps its earlier text.
-                condition = _alternationFlag = ResourceReader.ReadInt32(225516) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo1)), "", ResourceReader.ReadInt32(225520) <> 0) = ResourceReader.ReadInt32(225524), 1, 0) = ResourceReader.ReadInt32(225528)
+                condition = _alternationFlag = ResourceReader.ReadInt32(225516) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerInfo1)), "", ResourceReader.ReadInt32(225520) <> 0) = ResourceReader.ReadInt32(225524), 1, 0) = ResourceReader.ReadInt32(225528)
                 If condition Then
-                    TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo1))
+                    TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerInfo1))
                 Else
-                    condition = If(_alternationFlag = ResourceReader.ReadInt32(225532), 1, 0) = ResourceReader.ReadInt32(225536) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo2)), "", ResourceReader.ReadInt32(225540) <> 0) = ResourceReader.ReadInt32(225544), 1, 0) = ResourceReader.ReadInt32(225548)
-                    If condition Then TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo2))
+                    condition = If(_alternationFlag = ResourceReader.ReadInt32(225532), 1, 0) = ResourceReader.ReadInt32(225536) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerInfo2)), "", ResourceReader.ReadInt32(225540) <> 0) = ResourceReader.ReadInt32(225544), 1, 0) = ResourceReader.ReadInt32(225548)
+                    If condition Then TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerInfo2))
                 End If
             Case 1, 3
                 Holder009.Invoke(txtCustomerInfo, ResourceReader.ReadInt32(225552) <> 0)
@@ -227,7 +227,7 @@ Partial Public Class arReceiptNormal
         ProtectedSelfHolder040.Invoke(txtCompanyFooter, DayHolder.Run("", RecordStore.Defaults.FooterText))
 
         'receipt details
-        invoiceForm = ReportContext.ActiveDocument.InvoiceForm
+        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtCustomerName)))
         ' The signature line reuses the customer name, so a change to the name source here affects
         ' both fields.

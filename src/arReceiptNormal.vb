@@ -12,9 +12,9 @@ Partial Public Class arReceiptNormal
     ''' Each call reads the grid row at index _rowCount and advances it at the end, so detail
     ''' records must not outnumber the grid rows, or the row lookup fails.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs) Handles DetailSection.Format
         txtPage.Text = CStr(_currentPage) & StringTable2.GetString(3425)
-        With ReportContext.ActiveDocument.frmInvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceDetail
             If .chkCombineDescription.Checked Then
                 txtDescription.Text = Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225368)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225372)).Value))
             Else
@@ -31,10 +31,10 @@ Partial Public Class arReceiptNormal
             txtQuantity.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225400)).Value), StringTable2.GetString(9062))
             txtUnit.Text = Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225404)).Value))
         End With
-        If ReportContext.ActiveDocument.frmInvoiceDetail.chkShowRates.Checked Then
-            With ReportContext.ActiveDocument.frmInvoiceDetail
+        If ReportContext.ActiveDocument.InvoiceDetail.chkShowRates.Checked Then
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtRate.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225408)).Value), StringTable2.GetString(9062))
-                If ReportContext.ActiveDocument.frmInvoiceDetail.rbTaxPercent.Checked Then
+                If ReportContext.ActiveDocument.InvoiceDetail.rbTaxPercent.Checked Then
                     txtTaxRate.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225412)).Value), StringTable2.GetString(9062))
                 Else
                     txtTaxRate.Text = CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225416)).Value & StringTable2.GetString(10647))
@@ -45,7 +45,7 @@ Partial Public Class arReceiptNormal
             ' amounts as printed. Rows are counted only while rates are shown.
             _runningTotal += CDbl(txtAmount.Text)
         Else
-            With ReportContext.ActiveDocument.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtRate.Text = .txtEmptyValue.Text
                 txtTaxRate.Text = .txtEmptyValue.Text
                 txtAmount.Text = .txtEmptyValue.Text
@@ -56,16 +56,16 @@ Partial Public Class arReceiptNormal
         _rowCount += ResourceReader.ReadInt32(225424)
     End Sub
 
-    Private Sub FormatHeader(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatHeader(ByVal sender As Object, ByVal e As EventArgs) Handles PageHeaderSection.Format
         ' While txtPage is still empty, the total, words and note stay blank.
         If txtPage.Text = "" Then
-            With ReportContext.ActiveDocument.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtTotal.Text = ""
                 txtAmountInWords.Text = ""
                 txtNote.Text = ""
             End With
         Else
-            With ReportContext.ActiveDocument.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 If .chkShowRates.Checked Then
                     ' The header total is taken from the form's total box, not from
                     ' _runningTotal.
@@ -101,8 +101,8 @@ Partial Public Class arReceiptNormal
                 If RecordStore.Product.ShowDate Then
                     ' The date prints only when both the product flag and the form checkbox
                     ' are set.
-                    If ReportContext.ActiveDocument.frmInvoiceDetail.chkShowDate.Checked Then
-                        lblDate.Text = Format(ReportContext.ActiveDocument.frmInvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
+                    If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
+                        lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
                         lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(225452))
                     End If
                 End If

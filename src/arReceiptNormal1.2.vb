@@ -16,7 +16,7 @@ Partial Public Class arReceiptNormal1
     ''' Each call hands out one record, and setting EOF ends the report. So it yields exactly one
     ''' record per print item, and none when Items is empty.
     ''' </summary>
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _fetchCount += 1
         If _fetchCount > ReportContext.ActiveDocument.PrintInfo.Items.Count Then
             eArgs.EOF = True
@@ -31,7 +31,7 @@ Partial Public Class arReceiptNormal1
     ''' from 1 to GridNoOfPrints; with 3 it runs 1, 2, 3, 1. If GridNoOfPrints is 1 or less, it
     ''' stays at 1.
     ''' </summary>
-    Private Sub UpdatePageNumber(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdatePageNumber(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         If _instanceCounter >= GridNoOfPrints Then
             _instanceCounter = 1
         Else
@@ -39,7 +39,7 @@ Partial Public Class arReceiptNormal1
         End If
     End Sub
 
-    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim g As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
         g.Margins.Top = CmToInch(DesignMargin)
         g.Margins.Bottom = DesignMargin

@@ -10,14 +10,14 @@ Partial Public Class arReceiptNormal1
     ''' active invoice screen's controls and the product record again, so the printout follows the
     ''' screen as it is when printing.
     ''' </summary>
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         Dim phones, faxes As String
         Dim parts() As String
-        Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.chkCustomTitle), 1, 0) = ResourceReader.ReadInt32(228068))
+        Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkCustomTitle), 1, 0) = ResourceReader.ReadInt32(228068))
         If condition Then
             ' Only cases 0 and 1 set a title. Any other cboTitleType value leaves txtTitle
             ' unchanged.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.cboTitleType)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboTitleType)
                 Case 0
                     TextSetter.Apply(txtTitle, StringTable2.GetString(61831))
                 Case 1
@@ -26,11 +26,11 @@ Partial Public Class arReceiptNormal1
         Else
             ' Both cases assign the same custom title, so cboTitleType only decides whether a
             ' title is set at all. Values other than 0 or 1 set none.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.cboTitleType)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboTitleType)
                 Case 0
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCustomTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                 Case 1
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCustomTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
             End Select
         End If
 
@@ -39,7 +39,7 @@ Partial Public Class arReceiptNormal1
         condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoPath))
         Dim test As Boolean
         If condition Then
-            test = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.chkShowLogo)
+            test = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             ' The four company fields are set through InstanceHolder126 in every branch except
             ' this one. When the product logo is shown they keep the values they already have.
             If test Then
@@ -80,18 +80,18 @@ Partial Public Class arReceiptNormal1
 
         ' Modes 0 and 2 set the label's visibility and may set its text. Modes 1 and 3 only set
         ' visibility. Any other value leaves txtCopyLabel untouched.
-        Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.cboCopyMode)
+        Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboCopyMode)
             Case 0, 2
                 Holder009.Apply(txtCopyLabel, ResourceReader.ReadInt32(228124) <> 0)
                 ' _instanceCounter decides between the original text and the copy text. Each is
                 ' used only when its own form field passes the SlotHolder106 test. If neither
                 ' passes, txtCopyLabel keeps its previous text.
-                test = (_instanceCounter = ResourceReader.ReadInt32(228128)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtOriginalText)), "", ResourceReader.ReadInt32(228132) <> 0) = ResourceReader.ReadInt32(228136), 1, 0) = ResourceReader.ReadInt32(228140))
+                test = (_instanceCounter = ResourceReader.ReadInt32(228128)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtOriginalText)), "", ResourceReader.ReadInt32(228132) <> 0) = ResourceReader.ReadInt32(228136), 1, 0) = ResourceReader.ReadInt32(228140))
                 If test Then
-                    TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtOriginalText))
+                    TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtOriginalText))
                 Else
-                    test = (If(_instanceCounter = ResourceReader.ReadInt32(228144), 1, 0) = ResourceReader.ReadInt32(228148)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCopyText)), "", ResourceReader.ReadInt32(228152) <> 0) = ResourceReader.ReadInt32(228156), 1, 0) = ResourceReader.ReadInt32(228160))
-                    If test Then TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCopyText))
+                    test = (If(_instanceCounter = ResourceReader.ReadInt32(228144), 1, 0) = ResourceReader.ReadInt32(228148)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCopyText)), "", ResourceReader.ReadInt32(228152) <> 0) = ResourceReader.ReadInt32(228156), 1, 0) = ResourceReader.ReadInt32(228160))
+                    If test Then TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCopyText))
                 End If
             Case 1, 3
                 Holder009.Apply(txtCopyLabel, ResourceReader.ReadInt32(228164) <> 0)
@@ -222,7 +222,7 @@ Partial Public Class arReceiptNormal1
         If test Then ProtectedSelfHolder040.Apply(txtAddress, InstanceHolder095.Invoke(TextConverter.Apply(txtAddress), StringTable2.GetString(130359), faxes))
         ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", RecordStore.Product.VatNumber))
 
-        With ReportContext.ActiveDocument.InvoiceDetailForm
+        With ReportContext.ActiveDocument.InvoiceDetail
             ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
             ' txtCancelledNumber always gets the invoice number. Whether it prints is decided by
             ' chkCancelled further down.

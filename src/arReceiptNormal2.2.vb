@@ -28,7 +28,7 @@ Partial Public Class arReceiptNormal2
     ''' </summary>
     Private Shared _instanceCount As Integer
 
-    Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _currentPage = _currentPage + 1
         ' With a limit of 5, fetches 1 to 5 yield rows and the sixth ends the data; a limit of 0
         ' or less yields no rows.
@@ -39,7 +39,7 @@ Partial Public Class arReceiptNormal2
         End If
     End Sub
 
-    Private Sub OnPageStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' Cycles 1, 2, 3, 4, 1; the first page after the count is 0 gets 1.
         If _instanceCount < 4 Then
             _instanceCount = _instanceCount + 1
@@ -48,7 +48,7 @@ Partial Public Class arReceiptNormal2
         End If
     End Sub
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim ps As DataDynamics.ActiveReports.PageSettings
         ps = Me.PageSettings
         ' Half a centimetre is about 0.197 inch; the bottom margin stays at zero.

@@ -9,7 +9,7 @@ Partial Public Class arReceiptNormal2
     ''' Runs once per printed line and reads the grid row at _rowIndex, so each call prints the next
     ''' row only because the index advances at the end.
     ''' </summary>
-    Private Sub FormatReceiptLines(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatReceiptLines(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
 
         txtLineNumber.Text = CStr(_currentPage) & Global.Support.StringTable2.GetString(3425)
         With My.Forms.frmInvoiceDetail

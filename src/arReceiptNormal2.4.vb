@@ -6,7 +6,7 @@ Partial Public Class arReceiptNormal2
     ''' details, tax labels, the item row, payment lines and amounts in words. Later blocks
     ''' overwrite labels set by earlier ones, so the order of the blocks decides what prints.
     ''' </summary>
-    Private Sub Section_Format(sender As Object, e As System.EventArgs)
+    Private Sub Section_Format(sender As Object, e As System.EventArgs) Handles PageHeaderSection.Format
         Dim invoiceRow As frmInvoiceDetail.InvoiceEntryDataTable
 
         ' InStr tests whether the group name appears inside the Warlock name, so an exact match or

@@ -9,7 +9,7 @@ Partial Public Class arReceiptNormal3
 	Private WithEvents TxtSumDiscount As DataDynamics.ActiveReports.TextBox
 	Private WithEvents TxtSpecialDiscount As DataDynamics.ActiveReports.TextBox
 
-	Private Sub OnDetailFetch(ByVal a As Object, ByVal b As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+	Private Sub OnDetailFetch(ByVal a As Object, ByVal b As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
 		_detailCount = _detailCount + Support.ConstantTable.ReadInt32(233580)
 		' Checked on every fetch, so each row's visibility follows from how many rows came before
 		' it compared with the MaxRows limit.
@@ -20,7 +20,7 @@ Partial Public Class arReceiptNormal3
 		End If
 	End Sub
 
-	Private Sub OnPageStart(ByVal a As Object, ByVal b As EventArgs)
+	Private Sub OnPageStart(ByVal a As Object, ByVal b As EventArgs) Handles Me.PageStart
 		' The comparison result becomes 1 or 0 before it is tested, so the branch picks between
 		' resetting the counter and adding to it.
 		If If(_instanceCount < Support.ConstantTable.ReadInt32(233592), 1, 0) = Support.ConstantTable.ReadInt32(233596) Then
@@ -30,7 +30,7 @@ Partial Public Class arReceiptNormal3
 		End If
 	End Sub
 
-	Private Sub OnReportStart(ByVal a As Object, ByVal b As EventArgs)
+	Private Sub OnReportStart(ByVal a As Object, ByVal b As EventArgs) Handles Me.ReportStart
 		Dim c As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.GetPageSettings(Me)
 		' All four margins are set on the settings read at the top, before the paper branch runs.
 		Support.FlightHolder.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233608)))

@@ -18,7 +18,7 @@ Partial Public Class arReceiptNormal3
     ''' Runs once per printed line and reads grid row _rowCount, so the counter must advance
     ''' only after every cell is read.
     ''' </summary>
-    Private Sub DetailFormat(sender As Object, e As EventArgs)
+    Private Sub DetailFormat(sender As Object, e As EventArgs) Handles DetailBand.Format
 
         txtSN.Text = _detailCount & StringTable2.GetString(3425)
 

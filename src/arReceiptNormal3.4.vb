@@ -5,7 +5,7 @@ Imports Support
 Partial Public Class arReceiptNormal3
     Inherits ActiveReport
 
-    Private Sub FormatDetail(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatDetail(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageHeaderBand.Format
 
         ' Blank receipt: only the amount and remark fields are cleared. Logo, caption and payment
         ' date keep whatever they already hold.

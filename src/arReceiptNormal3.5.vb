@@ -7,16 +7,16 @@ Partial Public Class arReceiptNormal3
     ''' Fills the receipt header from RecordStore.Product and the open invoice form. Later steps
     ''' read text written by earlier ones, so the order of the blocks matters.
     ''' </summary>
-    Private Sub OnReportStart2(sender As Object, e As EventArgs)
+    Private Sub OnReportStart2(sender As Object, e As EventArgs) Handles Me.ReportStart
         Dim companyContact As String
         Dim companyWeb As String
         Dim parts As String()
         Dim invoiceForm As frmInvoiceDetail
-        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkDefaultTitle), 1, 0) = ResourceReader.ReadInt32(233756)
+        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkDefaultTitle), 1, 0) = ResourceReader.ReadInt32(233756)
         If flag Then
             ' Only document types 0 and 1 set a title. Any other index leaves txtHeaderTitle
             ' unchanged.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboDocumentType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType)
                 Case 0
                     TextSetter.Invoke(txtHeaderTitle, StringTable2.GetString(61831))
                 Case 1
@@ -25,11 +25,11 @@ Partial Public Class arReceiptNormal3
         Else
             ' Both types take the same text from txtDocumentTitle, so here the type only
             ' decides whether the title is set at all.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboDocumentType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType)
                 Case 0
-                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
+                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                 Case 1
-                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
+                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
             End Select
         End If
 
@@ -38,7 +38,7 @@ Partial Public Class arReceiptNormal3
         flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim condition As Boolean
         If flag Then
-            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkShowLogo)
+            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If condition Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(233760) <> 0)
@@ -84,18 +84,18 @@ Partial Public Class arReceiptNormal3
 
         ' Only payment modes 0 to 3 are handled. For any other mode txtPaymentInfo keeps its
         ' previous state.
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboPaymentMode)
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboPaymentMode)
             Case 0, 2
                 Holder009.Invoke(txtPaymentInfo, ResourceReader.ReadInt32(233812) <> 0)
                 ' VB's And does not short-circuit, so both sides are evaluated every time,
                 ' including the SlotHolder106 call on the label text. The note at 80 is tried
                 ' only when this check fails, so the label wins when both could apply.
-                condition = _instanceCount = ResourceReader.ReadInt32(233816) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentLabel)), "", ResourceReader.ReadInt32(233820) <> 0) = ResourceReader.ReadInt32(233824), 1, 0) = ResourceReader.ReadInt32(233828)
+                condition = _instanceCount = ResourceReader.ReadInt32(233816) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentLabel)), "", ResourceReader.ReadInt32(233820) <> 0) = ResourceReader.ReadInt32(233824), 1, 0) = ResourceReader.ReadInt32(233828)
                 If condition Then
-                    TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentLabel))
+                    TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentLabel))
                 Else
-                    condition = If(_instanceCount = ResourceReader.ReadInt32(233832), 1, 0) = ResourceReader.ReadInt32(233836) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentNote)), "", ResourceReader.ReadInt32(233840) <> 0) = ResourceReader.ReadInt32(233844), 1, 0) = ResourceReader.ReadInt32(233848)
-                    If condition Then TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentNote))
+                    condition = If(_instanceCount = ResourceReader.ReadInt32(233832), 1, 0) = ResourceReader.ReadInt32(233836) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentNote)), "", ResourceReader.ReadInt32(233840) <> 0) = ResourceReader.ReadInt32(233844), 1, 0) = ResourceReader.ReadInt32(233848)
+                    If condition Then TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentNote))
                 End If
             Case 1, 3
                 Holder009.Invoke(txtPaymentInfo, ResourceReader.ReadInt32(233852) <> 0)
@@ -228,7 +228,7 @@ Partial Public Class arReceiptNormal3
 
         ' From here on the invoice form is read through this local instead of the full
         ' ReportContext chain.
-        invoiceForm = ReportContext.ActiveDocument.InvoiceForm
+        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
         ' The printed number and the barcode come from the same txtInvoiceNumber text, so they
         ' always match.
         ProtectedSelfHolder040.Invoke(txtInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtInvoiceNumber)))

@@ -36,7 +36,7 @@ Partial Public Class arReceiptTax5x9
     Private WithEvents ThaiHeaderLabel As DataDynamics.ActiveReports.Label
 
 
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' Each fetch adds 15, not 1. With intReceiptCounter at 40, the counts 15 and 30 keep
         ' reading and 45 ends the data, so two rows are read.
         _fetchCount += 15
@@ -49,7 +49,7 @@ Partial Public Class arReceiptTax5x9
         End If
     End Sub
 
-    Private Sub ToggleAlternateRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleAlternateRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DetailBand.Format
         ' Cycles through 1 to ReceiptTax. With ReceiptTax at 3 and a start of 0, the values run 1,
         ' 2, 3, 1. At zero or below, it stays at 1.
         If (_instanceCounter < User.Print.ReceiptTax) Then
@@ -88,7 +88,7 @@ Partial Public Class arReceiptTax5x9
         End Select
     End Sub
 
-    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' Page setup runs first, then the three clear routines empty the text fields.
         Call PageSetup()
         Call clearEnglish()

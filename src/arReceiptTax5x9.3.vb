@@ -8,7 +8,7 @@ Partial Public Class arReceiptTax5x9
     ''' Fills one printed line from grid row _lineCounter, so that row must exist in dgvDetail when
     ''' each detail section formats.
     ''' </summary>
-    Private Sub DetailFormat(sender As Object, e As EventArgs)
+    Private Sub DetailFormat(sender As Object, e As EventArgs) Handles DetailBand.Format
         Me.txtItemNumber.Text = CStr(_fetchCount) & StringTable2.GetString(3425)
 
         With frmInvoiceDetail

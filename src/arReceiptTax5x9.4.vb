@@ -4,11 +4,11 @@ Imports Support
 Partial Public Class arReceiptTax5x9
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub PopulateReceiptTaxFields(sender As Object, e As EventArgs)
+    Private Sub PopulateReceiptTaxFields(sender As Object, e As EventArgs) Handles FooterBand.Format
         ' Without an invoice number only the figures and reference are cleared; the discount
         ' label, remarks and payment fields keep whatever they last held.
         If Me.txtInvoiceNo.Text = "" Then
-            With ReportContext.ActiveDocument.FormInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 Me.txtSubTotal.Text = ""
                 Me.txtDiscount.Text = ""
                 Me.txtNetTotal.Text = ""
@@ -24,7 +24,7 @@ Partial Public Class arReceiptTax5x9
             End With
 
         Else
-            With ReportContext.ActiveDocument.FormInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ' Unsaved invoices print the entry screen's default amount in every figure field,
                 ' and remarks, reference and payment details are left as they were.
                 If CBool(.IsSaved) Then
@@ -128,27 +128,27 @@ Partial Public Class arReceiptTax5x9
         ' The previous due needs both the shop default and the invoice flag, while the previous
         ' balance below needs only the invoice flag.
         If RecordStore.Defaults.ShowPreviousDue Then
-            If CBool(ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance) Then
+            If CBool(ReportContext.ActiveDocument.InvoiceDetail.ShowPreviousBalance) Then
                 ' CDbl throws if the previous balance is empty or not numeric.
-                Me.txtPreviousDue.Text = Format(CDbl(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
+                Me.txtPreviousDue.Text = Format(CDbl(ReportContext.ActiveDocument.InvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
                 Me.txtPreviousDue.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(237088))
             End If
         End If
 
-        If CBool(ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance) Then
-            Me.txtPreviousBalance.Text = Format(CDbl(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
+        If CBool(ReportContext.ActiveDocument.InvoiceDetail.ShowPreviousBalance) Then
+            Me.txtPreviousBalance.Text = Format(CDbl(ReportContext.ActiveDocument.InvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
             Me.txtPreviousBalance.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(237092))
         End If
 
         ' Only the label prefix depends on the invoice type; the customer name is always taken
         ' from the entry screen.
-        If CInt(ReportContext.ActiveDocument.FormInvoiceDetail.InvoiceType) = ResourceReader.ReadInt32(237096) Then
-            Me.lblCustomer.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.FormInvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
+        If CInt(ReportContext.ActiveDocument.InvoiceDetail.InvoiceType) = ResourceReader.ReadInt32(237096) Then
+            Me.lblCustomer.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
         Else
-            Me.lblCustomer.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.FormInvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
+            Me.lblCustomer.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
         End If
 
-        With ReportContext.ActiveDocument.FormInvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceDetail
             Select Case CInt(.PrintMode)
                 ' This range covers three consecutive print modes starting at the value read.
                 Case ResourceReader.ReadInt32(237100) To ResourceReader.ReadInt32(237100) + 2

@@ -8,7 +8,7 @@ Partial Public Class arReceiptTax5x9
     ''' ReportContext.ActiveDocument.InvoiceDetail is used throughout without a null check, so
     ''' that form must exist before this runs.
     ''' </summary>
-    Private Sub FillReceiptTaxFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillReceiptTaxFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim strPhone As String
         Dim strEmail As String
         Dim strBankName As String

@@ -48,7 +48,7 @@ Partial Public Class arReceiptTaxA5
     ''' </summary>
     Private Shared _pageIndex As Integer
 
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' Trim turns the Integer into a string and VB converts it back for the addition, so this
         ' is a plain increment.
         _currentPage = Trim(_currentPage) + 1
@@ -60,7 +60,7 @@ Partial Public Class arReceiptTaxA5
 
     End Sub
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' The first start, or any value below 1, sets it to 1; each later start adds one.
         If _pageIndex < 1 Then _pageIndex = 1 Else _pageIndex = _pageIndex + 1
 

@@ -4,7 +4,7 @@ Imports DataDynamics.ActiveReports.Document
 Partial Public Class arReceiptTaxA5
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub HandleReportStart(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub HandleReportStart(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Left = CmToInch(Support.ResourceReader.ReadSingle(280636))
             .Margins.Right = Support.ResourceReader.ReadSingle(280640)
@@ -56,7 +56,7 @@ Partial Public Class arReceiptTaxA5
         txtDocumentTitle.Text = UCase(frmInvoiceDetail.lblDocumentTitle.Text)
     End Sub
 
-    Private Sub HandleDetailFormat(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub HandleDetailFormat(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Detail.Format
         txtNumber.Text = _currentPage & Support.StringTable2.GetString(3425)
 
         With frmInvoiceDetail

@@ -10,7 +10,7 @@ Partial Class arReceiptTaxA5
     ''' instead. Only the paths shown set visibility or text, so anything not assigned keeps its
     ''' design-time value.
     ''' </summary>
-    Private Sub OnReportStart2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         If txtReference.Text = "" Then
             With frmInvoiceDetail
                 txtTotalHT.Text = ""

@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA5
     ''' must still be open while the report formats. Values are taken as they stand at that
     ''' moment.
     ''' </summary>
-    Private Sub FormatReceiptPage(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatReceiptPage(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
         Dim registrationText, customerPin, customerCity As String
         Dim parts As String()
         Dim invoiceForm As frmInvoiceDetail
