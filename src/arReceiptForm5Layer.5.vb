@@ -9,7 +9,7 @@ Partial Public Class arReceiptForm5Layer
         Dim invoiceDetail As frmInvoiceDetail
         ' The result picks one of three logo branches. matched is reused as a scratch flag in
         ' the phone and address sections, so its value here is not kept past the logo section.
-        Dim matched As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
+        Dim matched As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim condition As Boolean
 
         ' Company logo
@@ -19,7 +19,7 @@ Partial Public Class arReceiptForm5Layer
             ' the file test passed.
             condition = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If condition Then
-                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
+                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(221464) <> 0)
                 AssetHolder2.Apply(picLogo)
                 ' Each logo branch sets the position and size of the company name and address
@@ -68,7 +68,7 @@ Partial Public Class arReceiptForm5Layer
         End If
 
         ' Company name
-        condition = If(SlotHolder106.Invoke(RecordStore.Product.TradingName, "", ResourceReader.ReadInt32(221532) <> 0) = ResourceReader.ReadInt32(221536), 1, 0) = ResourceReader.ReadInt32(221540)
+        condition = If(SlotHolder106.Invoke(RecordStore.Product.TradeName, "", ResourceReader.ReadInt32(221532) <> 0) = ResourceReader.ReadInt32(221536), 1, 0) = ResourceReader.ReadInt32(221540)
         If condition Then
             ' The array size and every slot index are read from ResourceReader. Adding a part
             ' means raising the size read as well, or the assignment throws
@@ -77,7 +77,7 @@ Partial Public Class arReceiptForm5Layer
             parts(ResourceReader.ReadInt32(221548)) = ""
             parts(ResourceReader.ReadInt32(221552)) = SelfHolder042.Invoke(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(221556)) = StringTable2.GetString(326890)
-            parts(ResourceReader.ReadInt32(221560)) = RecordStore.Product.TradingName
+            parts(ResourceReader.ReadInt32(221560)) = RecordStore.Product.TradeName
             parts(ResourceReader.ReadInt32(221564)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Apply(txtCompanyName, SharedHolder031.Invoke(parts))
         Else
@@ -90,7 +90,7 @@ Partial Public Class arReceiptForm5Layer
         phoneLine = String.Empty
         ' ShowPhoneLabels only chooses which label strings go in front of the numbers. Both
         ' label sets share the same three cases: both numbers, phone only, fax only.
-        condition = If(RecordStore.Product.ShowPhoneLabels, 1, 0) = ResourceReader.ReadInt32(221568)
+        condition = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(221568)
         If condition Then
             ' VB's And does not short-circuit, so both the Phone and the Fax test always run.
             ' Comparisons bind tighter than And, so each side is compared first.
@@ -147,7 +147,7 @@ Partial Public Class arReceiptForm5Layer
         End If
 
         ' Company address
-        condition = If(RecordStore.Product.ShowPhoneLabels, 1, 0) = ResourceReader.ReadInt32(221764)
+        condition = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(221764)
         If condition Then
             ' The City test picks between two sets of separators around Area and City. Both
             ' sets end with the same separator and phoneLine.
@@ -161,7 +161,7 @@ Partial Public Class arReceiptForm5Layer
                 parts(ResourceReader.ReadInt32(221796)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(221800)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(221804)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(221808)) = SelfHolder042.Invoke(RecordStore.Product.PinCode)
+                parts(ResourceReader.ReadInt32(221808)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
                 ' phoneLine is appended after its separator even when it is empty.
                 parts(ResourceReader.ReadInt32(221812)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(221816)) = phoneLine
@@ -175,7 +175,7 @@ Partial Public Class arReceiptForm5Layer
                 parts(ResourceReader.ReadInt32(221840)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(221844)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(221848)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(221852)) = SelfHolder042.Invoke(RecordStore.Product.PinCode)
+                parts(ResourceReader.ReadInt32(221852)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(221856)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(221860)) = phoneLine
                 ProtectedSelfHolder040.Apply(txtCompanyAddress, SharedHolder031.Invoke(parts))
@@ -189,7 +189,7 @@ Partial Public Class arReceiptForm5Layer
             parts(ResourceReader.ReadInt32(221884)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(221888)) = SelfHolder042.Invoke(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(221892)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(221896)) = SelfHolder042.Invoke(RecordStore.Product.PinCode)
+            parts(ResourceReader.ReadInt32(221896)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
             parts(ResourceReader.ReadInt32(221900)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(221904)) = phoneLine
             ProtectedSelfHolder040.Apply(txtCompanyAddress, SharedHolder031.Invoke(parts))

@@ -109,34 +109,34 @@ Partial Public Class arReceiptForm6Layer
 		' strPhone starts empty. If no phone test matches, the address block still ends with an
 		' empty phone part.
 		strPhone = String.Empty
-		' ShowContacts chooses between two sets of string-table labels for the phone numbers. In
-		' each set the tests run as: both numbers, then Phone1 alone, then Phone2 alone. Only the
+		' UseLocalLabels chooses between two sets of string-table labels for the phone numbers. In
+		' each set the tests run as: both numbers, then Phone alone, then Mobile alone. Only the
 		' first match sets strPhone.
-		blnResult = (If(RecordStore.Product.ShowContacts, 1, 0) = ResourceReader.ReadInt32(223088))
+		blnResult = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(223088))
 		If blnResult Then
-			blnCheck = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223092) <> 0) = ResourceReader.ReadInt32(223096), 1, 0) = ResourceReader.ReadInt32(223100)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223104) <> 0) = ResourceReader.ReadInt32(223108), 1, 0) = ResourceReader.ReadInt32(223112))
+			blnCheck = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223092) <> 0) = ResourceReader.ReadInt32(223096), 1, 0) = ResourceReader.ReadInt32(223100)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223104) <> 0) = ResourceReader.ReadInt32(223108), 1, 0) = ResourceReader.ReadInt32(223112))
 			If blnCheck Then
-				strPhone = SharedHolder138.Invoke(StringTable2.GetString(326897), RecordStore.Product.Phone1, StringTable2.GetString(326916), RecordStore.Product.Phone2)
+				strPhone = SharedHolder138.Invoke(StringTable2.GetString(326897), RecordStore.Product.Phone, StringTable2.GetString(326916), RecordStore.Product.Mobile)
 			Else
-				blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223116) <> 0) = ResourceReader.ReadInt32(223120), 1, 0) = ResourceReader.ReadInt32(223124)) And (SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223128) <> 0) = ResourceReader.ReadInt32(223132))
+				blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223116) <> 0) = ResourceReader.ReadInt32(223120), 1, 0) = ResourceReader.ReadInt32(223124)) And (SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223128) <> 0) = ResourceReader.ReadInt32(223132))
 				If blnResult Then
-					strPhone = DayHolder.Invoke(StringTable2.GetString(326897), RecordStore.Product.Phone1)
+					strPhone = DayHolder.Invoke(StringTable2.GetString(326897), RecordStore.Product.Phone)
 				Else
-					blnResult = (SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223136) <> 0) = ResourceReader.ReadInt32(223140)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223144) <> 0) = ResourceReader.ReadInt32(223148), 1, 0) = ResourceReader.ReadInt32(223152))
-					If blnResult Then strPhone = DayHolder.Invoke(StringTable2.GetString(326933), RecordStore.Product.Phone2)
+					blnResult = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223136) <> 0) = ResourceReader.ReadInt32(223140)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223144) <> 0) = ResourceReader.ReadInt32(223148), 1, 0) = ResourceReader.ReadInt32(223152))
+					If blnResult Then strPhone = DayHolder.Invoke(StringTable2.GetString(326933), RecordStore.Product.Mobile)
 				End If
 			End If
 		Else
-			blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223156) <> 0) = ResourceReader.ReadInt32(223160), 1, 0) = ResourceReader.ReadInt32(223164)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223168) <> 0) = ResourceReader.ReadInt32(223172), 1, 0) = ResourceReader.ReadInt32(223176))
+			blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223156) <> 0) = ResourceReader.ReadInt32(223160), 1, 0) = ResourceReader.ReadInt32(223164)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223168) <> 0) = ResourceReader.ReadInt32(223172), 1, 0) = ResourceReader.ReadInt32(223176))
 			If blnResult Then
-				strPhone = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone1, StringTable2.GetString(295780), RecordStore.Product.Phone2)
+				strPhone = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone, StringTable2.GetString(295780), RecordStore.Product.Mobile)
 			Else
-				blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223180) <> 0) = ResourceReader.ReadInt32(223184), 1, 0) = ResourceReader.ReadInt32(223188)) And (SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223192) <> 0) = ResourceReader.ReadInt32(223196))
+				blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223180) <> 0) = ResourceReader.ReadInt32(223184), 1, 0) = ResourceReader.ReadInt32(223188)) And (SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223192) <> 0) = ResourceReader.ReadInt32(223196))
 				If blnResult Then
-					strPhone = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone1)
+					strPhone = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone)
 				Else
-					blnResult = (SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223200) <> 0) = ResourceReader.ReadInt32(223204)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223208) <> 0) = ResourceReader.ReadInt32(223212), 1, 0) = ResourceReader.ReadInt32(223216))
-					If blnResult Then strPhone = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Product.Phone2)
+					blnResult = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223200) <> 0) = ResourceReader.ReadInt32(223204)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223208) <> 0) = ResourceReader.ReadInt32(223212), 1, 0) = ResourceReader.ReadInt32(223216))
+					If blnResult Then strPhone = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Product.Mobile)
 				End If
 			End If
 		End If
@@ -158,35 +158,35 @@ Partial Public Class arReceiptForm6Layer
 			End If
 		End If
 
-		blnResult = (If(RecordStore.Product.ShowContacts, 1, 0) = ResourceReader.ReadInt32(223284))
+		blnResult = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(223284))
 		If blnResult Then
-			' Address3 is compared with a string-table value. The result only chooses which
-			' separators go between the address lines; the order Address1 to Address4 followed by
+			' City is compared with a string-table value. The result only chooses which
+			' separators go between the address lines; the order Address, Area, City, Country followed by
 			' strPhone is the same in every layout.
-			blnCheck = (SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.Address3), StringTable2.GetString(109006), ResourceReader.ReadInt32(223288) <> 0) = ResourceReader.ReadInt32(223292))
+			blnCheck = (SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(223288) <> 0) = ResourceReader.ReadInt32(223292))
 			If blnCheck Then
 				strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(223296))
 				strParts(ResourceReader.ReadInt32(223300)) = ""
-				strParts(ResourceReader.ReadInt32(223304)) = RecordStore.Product.Address1
+				strParts(ResourceReader.ReadInt32(223304)) = RecordStore.Product.Address
 				strParts(ResourceReader.ReadInt32(223308)) = StringTable2.GetString(69591)
-				strParts(ResourceReader.ReadInt32(223312)) = SelfHolder042.Invoke(RecordStore.Product.Address2)
+				strParts(ResourceReader.ReadInt32(223312)) = SelfHolder042.Invoke(RecordStore.Product.Area)
 				strParts(ResourceReader.ReadInt32(223316)) = StringTable2.GetString(69588)
-				strParts(ResourceReader.ReadInt32(223320)) = SelfHolder042.Invoke(RecordStore.Product.Address3)
+				strParts(ResourceReader.ReadInt32(223320)) = SelfHolder042.Invoke(RecordStore.Product.City)
 				strParts(ResourceReader.ReadInt32(223324)) = StringTable2.GetString(69588)
-				strParts(ResourceReader.ReadInt32(223328)) = SelfHolder042.Invoke(RecordStore.Product.Address4)
+				strParts(ResourceReader.ReadInt32(223328)) = SelfHolder042.Invoke(RecordStore.Product.Country)
 				strParts(ResourceReader.ReadInt32(223332)) = StringTable2.GetString(130359)
 				strParts(ResourceReader.ReadInt32(223336)) = strPhone
 				ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(strParts))
 			Else
 				strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(223340))
 				strParts(ResourceReader.ReadInt32(223344)) = ""
-				strParts(ResourceReader.ReadInt32(223348)) = SelfHolder042.Invoke(RecordStore.Product.Address1)
+				strParts(ResourceReader.ReadInt32(223348)) = SelfHolder042.Invoke(RecordStore.Product.Address)
 				strParts(ResourceReader.ReadInt32(223352)) = StringTable2.GetString(69574)
-				strParts(ResourceReader.ReadInt32(223356)) = SelfHolder042.Invoke(RecordStore.Product.Address2)
+				strParts(ResourceReader.ReadInt32(223356)) = SelfHolder042.Invoke(RecordStore.Product.Area)
 				strParts(ResourceReader.ReadInt32(223360)) = StringTable2.GetString(69581)
-				strParts(ResourceReader.ReadInt32(223364)) = SelfHolder042.Invoke(RecordStore.Product.Address3)
+				strParts(ResourceReader.ReadInt32(223364)) = SelfHolder042.Invoke(RecordStore.Product.City)
 				strParts(ResourceReader.ReadInt32(223368)) = StringTable2.GetString(69588)
-				strParts(ResourceReader.ReadInt32(223372)) = SelfHolder042.Invoke(RecordStore.Product.Address4)
+				strParts(ResourceReader.ReadInt32(223372)) = SelfHolder042.Invoke(RecordStore.Product.Country)
 				strParts(ResourceReader.ReadInt32(223376)) = StringTable2.GetString(130359)
 				strParts(ResourceReader.ReadInt32(223380)) = strPhone
 				ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(strParts))
@@ -195,13 +195,13 @@ Partial Public Class arReceiptForm6Layer
 			' When contacts are not shown, the same separator goes between all four address lines.
 			strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(223384))
 			strParts(ResourceReader.ReadInt32(223388)) = ""
-			strParts(ResourceReader.ReadInt32(223392)) = RecordStore.Product.Address1
+			strParts(ResourceReader.ReadInt32(223392)) = RecordStore.Product.Address
 			strParts(ResourceReader.ReadInt32(223396)) = StringTable2.GetString(69588)
-			strParts(ResourceReader.ReadInt32(223400)) = SelfHolder042.Invoke(RecordStore.Product.Address2)
+			strParts(ResourceReader.ReadInt32(223400)) = SelfHolder042.Invoke(RecordStore.Product.Area)
 			strParts(ResourceReader.ReadInt32(223404)) = StringTable2.GetString(69588)
-			strParts(ResourceReader.ReadInt32(223408)) = SelfHolder042.Invoke(RecordStore.Product.Address3)
+			strParts(ResourceReader.ReadInt32(223408)) = SelfHolder042.Invoke(RecordStore.Product.City)
 			strParts(ResourceReader.ReadInt32(223412)) = StringTable2.GetString(69588)
-			strParts(ResourceReader.ReadInt32(223416)) = SelfHolder042.Invoke(RecordStore.Product.Address4)
+			strParts(ResourceReader.ReadInt32(223416)) = SelfHolder042.Invoke(RecordStore.Product.Country)
 			strParts(ResourceReader.ReadInt32(223420)) = StringTable2.GetString(130359)
 			strParts(ResourceReader.ReadInt32(223424)) = strPhone
 			ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(strParts))

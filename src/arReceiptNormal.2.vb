@@ -36,7 +36,7 @@ Partial Public Class arReceiptNormal
         End If
 
         'company logo
-        flag = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName))
+        flag = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim condition As Boolean
         ' The stored logo file is loaded only when its file test passes and chkShowLogo is
         ' checked. Otherwise a second stored file name is tested, and after that the code falls
@@ -46,7 +46,7 @@ Partial Public Class arReceiptNormal
         If flag Then
             condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If condition Then
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(225460) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -102,20 +102,20 @@ Partial Public Class arReceiptNormal
         End Select
 
         'company name
-        condition = If(SlotHolder106.Run(RecordStore.Defaults.CompanyNameEnglish, "", ResourceReader.ReadInt32(225556) <> 0) = ResourceReader.ReadInt32(225560), 1, 0) = ResourceReader.ReadInt32(225564)
+        condition = If(SlotHolder106.Run(RecordStore.Product.CompanyNameEnglish, "", ResourceReader.ReadInt32(225556) <> 0) = ResourceReader.ReadInt32(225560), 1, 0) = ResourceReader.ReadInt32(225564)
         If condition Then
             ' Every index written below must lie inside the array created here. A slot that is
             ' never written stays Nothing and is still passed to SharedHolder031 with the rest.
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(225568))
             parts(ResourceReader.ReadInt32(225572)) = ""
-            parts(ResourceReader.ReadInt32(225576)) = SelfHolder042.Run(RecordStore.Defaults.CompanyName)
+            parts(ResourceReader.ReadInt32(225576)) = SelfHolder042.Run(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(225580)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(225584)) = RecordStore.Defaults.CompanyNameEnglish
+            parts(ResourceReader.ReadInt32(225584)) = RecordStore.Product.CompanyNameEnglish
             parts(ResourceReader.ReadInt32(225588)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Run(parts))
         Else
             ' Only the local company name is used when the English-name test fails.
-            ProtectedSelfHolder040.Invoke(txtCompanyName, DayHolder.Run("", SelfHolder042.Run(RecordStore.Defaults.CompanyName)))
+            ProtectedSelfHolder040.Invoke(txtCompanyName, DayHolder.Run("", SelfHolder042.Run(RecordStore.Product.CompanyName)))
         End If
 
         'phone and mobile
@@ -125,81 +125,81 @@ Partial Public Class arReceiptNormal
         ' and mobile, phone only, and mobile only. Only the label strings differ. When none
         ' matches, the suffix stays String.Empty, but the address still ends with the string
         ' placed before it.
-        condition = If(RecordStore.Defaults.UseArabicLabels, 1, 0) = ResourceReader.ReadInt32(225592)
+        condition = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(225592)
         If condition Then
-            flag = If(SlotHolder106.Run(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(225596) <> 0) = ResourceReader.ReadInt32(225600), 1, 0) = ResourceReader.ReadInt32(225604) And If(SlotHolder106.Run(RecordStore.Defaults.Mobile, "", ResourceReader.ReadInt32(225608) <> 0) = ResourceReader.ReadInt32(225612), 1, 0) = ResourceReader.ReadInt32(225616)
+            flag = If(SlotHolder106.Run(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(225596) <> 0) = ResourceReader.ReadInt32(225600), 1, 0) = ResourceReader.ReadInt32(225604) And If(SlotHolder106.Run(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(225608) <> 0) = ResourceReader.ReadInt32(225612), 1, 0) = ResourceReader.ReadInt32(225616)
             If flag Then
-                addressSuffix = SharedHolder138.Run(StringTable2.GetString(327398), RecordStore.Defaults.Phone, StringTable2.GetString(326948), RecordStore.Defaults.Mobile)
+                addressSuffix = SharedHolder138.Run(StringTable2.GetString(327398), RecordStore.Product.Phone, StringTable2.GetString(326948), RecordStore.Product.Mobile)
             Else
-                condition = If(SlotHolder106.Run(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(225620) <> 0) = ResourceReader.ReadInt32(225624), 1, 0) = ResourceReader.ReadInt32(225628) And SlotHolder106.Run(RecordStore.Defaults.Mobile, "", ResourceReader.ReadInt32(225632) <> 0) = ResourceReader.ReadInt32(225636)
+                condition = If(SlotHolder106.Run(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(225620) <> 0) = ResourceReader.ReadInt32(225624), 1, 0) = ResourceReader.ReadInt32(225628) And SlotHolder106.Run(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(225632) <> 0) = ResourceReader.ReadInt32(225636)
                 If condition Then
-                    addressSuffix = DayHolder.Run(StringTable2.GetString(327398), RecordStore.Defaults.Phone)
+                    addressSuffix = DayHolder.Run(StringTable2.GetString(327398), RecordStore.Product.Phone)
                 Else
-                    condition = SlotHolder106.Run(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(225640) <> 0) = ResourceReader.ReadInt32(225644) And If(SlotHolder106.Run(RecordStore.Defaults.Mobile, "", ResourceReader.ReadInt32(225648) <> 0) = ResourceReader.ReadInt32(225652), 1, 0) = ResourceReader.ReadInt32(225656)
-                    If condition Then addressSuffix = DayHolder.Run(StringTable2.GetString(327409), RecordStore.Defaults.Mobile)
+                    condition = SlotHolder106.Run(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(225640) <> 0) = ResourceReader.ReadInt32(225644) And If(SlotHolder106.Run(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(225648) <> 0) = ResourceReader.ReadInt32(225652), 1, 0) = ResourceReader.ReadInt32(225656)
+                    If condition Then addressSuffix = DayHolder.Run(StringTable2.GetString(327409), RecordStore.Product.Mobile)
                 End If
             End If
         Else
-            condition = If(SlotHolder106.Run(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(225660) <> 0) = ResourceReader.ReadInt32(225664), 1, 0) = ResourceReader.ReadInt32(225668) And If(SlotHolder106.Run(RecordStore.Defaults.Mobile, "", ResourceReader.ReadInt32(225672) <> 0) = ResourceReader.ReadInt32(225676), 1, 0) = ResourceReader.ReadInt32(225680)
+            condition = If(SlotHolder106.Run(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(225660) <> 0) = ResourceReader.ReadInt32(225664), 1, 0) = ResourceReader.ReadInt32(225668) And If(SlotHolder106.Run(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(225672) <> 0) = ResourceReader.ReadInt32(225676), 1, 0) = ResourceReader.ReadInt32(225680)
             If condition Then
-                addressSuffix = SharedHolder138.Run(StringTable2.GetString(327424), RecordStore.Defaults.Phone, StringTable2.GetString(327435), RecordStore.Defaults.Mobile)
+                addressSuffix = SharedHolder138.Run(StringTable2.GetString(327424), RecordStore.Product.Phone, StringTable2.GetString(327435), RecordStore.Product.Mobile)
             Else
-                condition = If(SlotHolder106.Run(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(225684) <> 0) = ResourceReader.ReadInt32(225688), 1, 0) = ResourceReader.ReadInt32(225692) And SlotHolder106.Run(RecordStore.Defaults.Mobile, "", ResourceReader.ReadInt32(225696) <> 0) = ResourceReader.ReadInt32(225700)
+                condition = If(SlotHolder106.Run(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(225684) <> 0) = ResourceReader.ReadInt32(225688), 1, 0) = ResourceReader.ReadInt32(225692) And SlotHolder106.Run(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(225696) <> 0) = ResourceReader.ReadInt32(225700)
                 If condition Then
-                    addressSuffix = DayHolder.Run(StringTable2.GetString(327424), RecordStore.Defaults.Phone)
+                    addressSuffix = DayHolder.Run(StringTable2.GetString(327424), RecordStore.Product.Phone)
                 Else
-                    condition = SlotHolder106.Run(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(225704) <> 0) = ResourceReader.ReadInt32(225708) And If(SlotHolder106.Run(RecordStore.Defaults.Mobile, "", ResourceReader.ReadInt32(225712) <> 0) = ResourceReader.ReadInt32(225716), 1, 0) = ResourceReader.ReadInt32(225720)
-                    If condition Then addressSuffix = DayHolder.Run(StringTable2.GetString(327448), RecordStore.Defaults.Mobile)
+                    condition = SlotHolder106.Run(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(225704) <> 0) = ResourceReader.ReadInt32(225708) And If(SlotHolder106.Run(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(225712) <> 0) = ResourceReader.ReadInt32(225716), 1, 0) = ResourceReader.ReadInt32(225720)
+                    If condition Then addressSuffix = DayHolder.Run(StringTable2.GetString(327448), RecordStore.Product.Mobile)
                 End If
             End If
         End If
 
         'fax and e-mail
         contactText = String.Empty
-        condition = If(SlotHolder106.Run(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(225724) <> 0) = ResourceReader.ReadInt32(225728), 1, 0) = ResourceReader.ReadInt32(225732) And If(SlotHolder106.Run(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(225736) <> 0) = ResourceReader.ReadInt32(225740), 1, 0) = ResourceReader.ReadInt32(225744)
+        condition = If(SlotHolder106.Run(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(225724) <> 0) = ResourceReader.ReadInt32(225728), 1, 0) = ResourceReader.ReadInt32(225732) And If(SlotHolder106.Run(RecordStore.Product.Email, "", ResourceReader.ReadInt32(225736) <> 0) = ResourceReader.ReadInt32(225740), 1, 0) = ResourceReader.ReadInt32(225744)
         If condition Then
-            contactText = SharedHolder138.Run("", RecordStore.Defaults.Fax, StringTable2.GetString(130359), RecordStore.Defaults.Email)
+            contactText = SharedHolder138.Run("", RecordStore.Product.Fax, StringTable2.GetString(130359), RecordStore.Product.Email)
         Else
-            condition = If(SlotHolder106.Run(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(225748) <> 0) = ResourceReader.ReadInt32(225752), 1, 0) = ResourceReader.ReadInt32(225756) And SlotHolder106.Run(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(225760) <> 0) = ResourceReader.ReadInt32(225764)
+            condition = If(SlotHolder106.Run(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(225748) <> 0) = ResourceReader.ReadInt32(225752), 1, 0) = ResourceReader.ReadInt32(225756) And SlotHolder106.Run(RecordStore.Product.Email, "", ResourceReader.ReadInt32(225760) <> 0) = ResourceReader.ReadInt32(225764)
             If condition Then
-                contactText = DayHolder.Run("", RecordStore.Defaults.Fax)
+                contactText = DayHolder.Run("", RecordStore.Product.Fax)
             Else
-                condition = SlotHolder106.Run(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(225768) <> 0) = ResourceReader.ReadInt32(225772) And If(SlotHolder106.Run(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(225776) <> 0) = ResourceReader.ReadInt32(225780), 1, 0) = ResourceReader.ReadInt32(225784)
-                If condition Then contactText = DayHolder.Run("", RecordStore.Defaults.Email)
+                condition = SlotHolder106.Run(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(225768) <> 0) = ResourceReader.ReadInt32(225772) And If(SlotHolder106.Run(RecordStore.Product.Email, "", ResourceReader.ReadInt32(225776) <> 0) = ResourceReader.ReadInt32(225780), 1, 0) = ResourceReader.ReadInt32(225784)
+                If condition Then contactText = DayHolder.Run("", RecordStore.Product.Email)
             End If
         End If
 
         'company address
-        condition = If(RecordStore.Defaults.UseArabicLabels, 1, 0) = ResourceReader.ReadInt32(225788)
+        condition = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(225788)
         ' There are three address layouts. Two apply under UseArabicLabels and are chosen by
         ' comparing City with a string-table entry; the third applies otherwise. All three share
         ' the slot order address, district, city, country, then addressSuffix. Only the strings
         ' between the slots differ.
         If condition Then
-            flag = SlotHolder106.Run(SelfHolder042.Run(RecordStore.Defaults.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(225792) <> 0) = ResourceReader.ReadInt32(225796)
+            flag = SlotHolder106.Run(SelfHolder042.Run(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(225792) <> 0) = ResourceReader.ReadInt32(225796)
             If flag Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(225800))
                 parts(ResourceReader.ReadInt32(225804)) = ""
-                parts(ResourceReader.ReadInt32(225808)) = RecordStore.Defaults.Address
+                parts(ResourceReader.ReadInt32(225808)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(225812)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(225816)) = SelfHolder042.Run(RecordStore.Defaults.District)
+                parts(ResourceReader.ReadInt32(225816)) = SelfHolder042.Run(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(225820)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(225824)) = SelfHolder042.Run(RecordStore.Defaults.City)
+                parts(ResourceReader.ReadInt32(225824)) = SelfHolder042.Run(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(225828)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(225832)) = SelfHolder042.Run(RecordStore.Defaults.Country)
+                parts(ResourceReader.ReadInt32(225832)) = SelfHolder042.Run(RecordStore.Product.Country)
                 parts(ResourceReader.ReadInt32(225836)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(225840)) = addressSuffix
                 ProtectedSelfHolder040.Invoke(txtCompanyAddress, SharedHolder031.Run(parts))
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(225844))
                 parts(ResourceReader.ReadInt32(225848)) = ""
-                parts(ResourceReader.ReadInt32(225852)) = SelfHolder042.Run(RecordStore.Defaults.Address)
+                parts(ResourceReader.ReadInt32(225852)) = SelfHolder042.Run(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(225856)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(225860)) = SelfHolder042.Run(RecordStore.Defaults.District)
+                parts(ResourceReader.ReadInt32(225860)) = SelfHolder042.Run(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(225864)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(225868)) = SelfHolder042.Run(RecordStore.Defaults.City)
+                parts(ResourceReader.ReadInt32(225868)) = SelfHolder042.Run(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(225872)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(225876)) = SelfHolder042.Run(RecordStore.Defaults.Country)
+                parts(ResourceReader.ReadInt32(225876)) = SelfHolder042.Run(RecordStore.Product.Country)
                 parts(ResourceReader.ReadInt32(225880)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(225884)) = addressSuffix
                 ProtectedSelfHolder040.Invoke(txtCompanyAddress, SharedHolder031.Run(parts))
@@ -207,24 +207,24 @@ Partial Public Class arReceiptNormal
         Else
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(225888))
             parts(ResourceReader.ReadInt32(225892)) = ""
-            parts(ResourceReader.ReadInt32(225896)) = RecordStore.Defaults.Address
+            parts(ResourceReader.ReadInt32(225896)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(225900)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(225904)) = SelfHolder042.Run(RecordStore.Defaults.District)
+            parts(ResourceReader.ReadInt32(225904)) = SelfHolder042.Run(RecordStore.Product.Area)
             parts(ResourceReader.ReadInt32(225908)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(225912)) = SelfHolder042.Run(RecordStore.Defaults.City)
+            parts(ResourceReader.ReadInt32(225912)) = SelfHolder042.Run(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(225916)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(225920)) = SelfHolder042.Run(RecordStore.Defaults.Country)
+            parts(ResourceReader.ReadInt32(225920)) = SelfHolder042.Run(RecordStore.Product.Country)
             parts(ResourceReader.ReadInt32(225924)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(225928)) = addressSuffix
             ProtectedSelfHolder040.Invoke(txtCompanyAddress, SharedHolder031.Run(parts))
         End If
 
-        condition = If(SlotHolder106.Run(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(225932) <> 0) = ResourceReader.ReadInt32(225936), 1, 0) = ResourceReader.ReadInt32(225940) Or If(SlotHolder106.Run(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(225944) <> 0) = ResourceReader.ReadInt32(225948), 1, 0) = ResourceReader.ReadInt32(225952)
+        condition = If(SlotHolder106.Run(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(225932) <> 0) = ResourceReader.ReadInt32(225936), 1, 0) = ResourceReader.ReadInt32(225940) Or If(SlotHolder106.Run(RecordStore.Product.Email, "", ResourceReader.ReadInt32(225944) <> 0) = ResourceReader.ReadInt32(225948), 1, 0) = ResourceReader.ReadInt32(225952)
         ' This reads txtCompanyAddress back and appends contactText to it, so it must run after
         ' the address block above. The test uses Or: passing the fax test or the email test is
         ' enough. When neither passes, the address keeps only the text built from addressSuffix.
         If condition Then ProtectedSelfHolder040.Invoke(txtCompanyAddress, InstanceHolder095.Run(TextConverter.Invoke(txtCompanyAddress), StringTable2.GetString(130359), contactText))
-        ProtectedSelfHolder040.Invoke(txtCompanyFooter, DayHolder.Run("", RecordStore.Defaults.FooterText))
+        ProtectedSelfHolder040.Invoke(txtCompanyFooter, DayHolder.Run("", RecordStore.Product.FooterText))
 
         'receipt details
         invoiceForm = ReportContext.ActiveDocument.InvoiceDetail

@@ -36,14 +36,14 @@ Partial Public Class arReceiptNormal1
 
         ' The product logo path is checked first. If that fails, the image at the string-table
         ' path is tried, and LogoImageHolder.LogoImage is the last fallback.
-        condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoPath))
+        condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim test As Boolean
         If condition Then
             test = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             ' The four company fields are set through InstanceHolder126 in every branch except
             ' this one. When the product logo is shown they keep the values they already have.
             If test Then
-                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoPath)))
+                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(228072) <> 0)
                 AssetHolder2.Apply(picLogo)
             Else
@@ -119,31 +119,31 @@ Partial Public Class arReceiptNormal1
         phones = String.Empty
         test = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(228204))
         ' UseLocalLabels only picks which string-table labels go before each number. Both sides
-        ' test the same three cases: both numbers, Phone1 alone, Phone2 alone.
+        ' test the same three cases: both numbers, Phone alone, Mobile alone.
         If test Then
-            condition = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(228208) <> 0) = ResourceReader.ReadInt32(228212), 1, 0) = ResourceReader.ReadInt32(228216)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(228220) <> 0) = ResourceReader.ReadInt32(228224), 1, 0) = ResourceReader.ReadInt32(228228))
+            condition = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(228208) <> 0) = ResourceReader.ReadInt32(228212), 1, 0) = ResourceReader.ReadInt32(228216)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(228220) <> 0) = ResourceReader.ReadInt32(228224), 1, 0) = ResourceReader.ReadInt32(228228))
             If condition Then
-                phones = SharedHolder138.Invoke(StringTable2.GetString(327398), RecordStore.Product.Phone1, StringTable2.GetString(326948), RecordStore.Product.Phone2)
+                phones = SharedHolder138.Invoke(StringTable2.GetString(327398), RecordStore.Product.Phone, StringTable2.GetString(326948), RecordStore.Product.Mobile)
             Else
-                test = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(228232) <> 0) = ResourceReader.ReadInt32(228236), 1, 0) = ResourceReader.ReadInt32(228240)) And (SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(228244) <> 0) = ResourceReader.ReadInt32(228248))
+                test = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(228232) <> 0) = ResourceReader.ReadInt32(228236), 1, 0) = ResourceReader.ReadInt32(228240)) And (SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(228244) <> 0) = ResourceReader.ReadInt32(228248))
                 If test Then
-                    phones = DayHolder.Invoke(StringTable2.GetString(327398), RecordStore.Product.Phone1)
+                    phones = DayHolder.Invoke(StringTable2.GetString(327398), RecordStore.Product.Phone)
                 Else
-                    test = (SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(228252) <> 0) = ResourceReader.ReadInt32(228256)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(228260) <> 0) = ResourceReader.ReadInt32(228264), 1, 0) = ResourceReader.ReadInt32(228268))
-                    If test Then phones = DayHolder.Invoke(StringTable2.GetString(327409), RecordStore.Product.Phone2)
+                    test = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(228252) <> 0) = ResourceReader.ReadInt32(228256)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(228260) <> 0) = ResourceReader.ReadInt32(228264), 1, 0) = ResourceReader.ReadInt32(228268))
+                    If test Then phones = DayHolder.Invoke(StringTable2.GetString(327409), RecordStore.Product.Mobile)
                 End If
             End If
         Else
-            test = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(228272) <> 0) = ResourceReader.ReadInt32(228276), 1, 0) = ResourceReader.ReadInt32(228280)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(228284) <> 0) = ResourceReader.ReadInt32(228288), 1, 0) = ResourceReader.ReadInt32(228292))
+            test = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(228272) <> 0) = ResourceReader.ReadInt32(228276), 1, 0) = ResourceReader.ReadInt32(228280)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(228284) <> 0) = ResourceReader.ReadInt32(228288), 1, 0) = ResourceReader.ReadInt32(228292))
             If test Then
-                phones = SharedHolder138.Invoke(StringTable2.GetString(327424), RecordStore.Product.Phone1, StringTable2.GetString(327435), RecordStore.Product.Phone2)
+                phones = SharedHolder138.Invoke(StringTable2.GetString(327424), RecordStore.Product.Phone, StringTable2.GetString(327435), RecordStore.Product.Mobile)
             Else
-                test = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(228296) <> 0) = ResourceReader.ReadInt32(228300), 1, 0) = ResourceReader.ReadInt32(228304)) And (SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(228308) <> 0) = ResourceReader.ReadInt32(228312))
+                test = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(228296) <> 0) = ResourceReader.ReadInt32(228300), 1, 0) = ResourceReader.ReadInt32(228304)) And (SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(228308) <> 0) = ResourceReader.ReadInt32(228312))
                 If test Then
-                    phones = DayHolder.Invoke(StringTable2.GetString(327424), RecordStore.Product.Phone1)
+                    phones = DayHolder.Invoke(StringTable2.GetString(327424), RecordStore.Product.Phone)
                 Else
-                    test = (SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(228316) <> 0) = ResourceReader.ReadInt32(228320)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(228324) <> 0) = ResourceReader.ReadInt32(228328), 1, 0) = ResourceReader.ReadInt32(228332))
-                    If test Then phones = DayHolder.Invoke(StringTable2.GetString(327448), RecordStore.Product.Phone2)
+                    test = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(228316) <> 0) = ResourceReader.ReadInt32(228320)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(228324) <> 0) = ResourceReader.ReadInt32(228328), 1, 0) = ResourceReader.ReadInt32(228332))
+                    If test Then phones = DayHolder.Invoke(StringTable2.GetString(327448), RecordStore.Product.Mobile)
                 End If
             End If
         End If
@@ -151,18 +151,18 @@ Partial Public Class arReceiptNormal1
         ' Reset so the fax text appended to the address is empty rather than Nothing when no
         ' branch below matches.
         faxes = String.Empty
-        ' Same three cases as the phones: both faxes, Fax1 alone, Fax2 alone. There is no leading
-        ' label, only a string-table entry between the two numbers.
-        test = (If(SlotHolder106.Invoke(RecordStore.Product.Fax1, "", ResourceReader.ReadInt32(228336) <> 0) = ResourceReader.ReadInt32(228340), 1, 0) = ResourceReader.ReadInt32(228344)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax2, "", ResourceReader.ReadInt32(228348) <> 0) = ResourceReader.ReadInt32(228352), 1, 0) = ResourceReader.ReadInt32(228356))
+        ' Same three cases as the phones: fax and e-mail, Fax alone, Email alone. There is no leading
+        ' label, only a string-table entry between the two.
+        test = (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(228336) <> 0) = ResourceReader.ReadInt32(228340), 1, 0) = ResourceReader.ReadInt32(228344)) And (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(228348) <> 0) = ResourceReader.ReadInt32(228352), 1, 0) = ResourceReader.ReadInt32(228356))
         If test Then
-            faxes = SharedHolder138.Invoke("", RecordStore.Product.Fax1, StringTable2.GetString(130359), RecordStore.Product.Fax2)
+            faxes = SharedHolder138.Invoke("", RecordStore.Product.Fax, StringTable2.GetString(130359), RecordStore.Product.Email)
         Else
-            test = (If(SlotHolder106.Invoke(RecordStore.Product.Fax1, "", ResourceReader.ReadInt32(228360) <> 0) = ResourceReader.ReadInt32(228364), 1, 0) = ResourceReader.ReadInt32(228368)) And (SlotHolder106.Invoke(RecordStore.Product.Fax2, "", ResourceReader.ReadInt32(228372) <> 0) = ResourceReader.ReadInt32(228376))
+            test = (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(228360) <> 0) = ResourceReader.ReadInt32(228364), 1, 0) = ResourceReader.ReadInt32(228368)) And (SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(228372) <> 0) = ResourceReader.ReadInt32(228376))
             If test Then
-                faxes = DayHolder.Invoke("", RecordStore.Product.Fax1)
+                faxes = DayHolder.Invoke("", RecordStore.Product.Fax)
             Else
-                test = (SlotHolder106.Invoke(RecordStore.Product.Fax1, "", ResourceReader.ReadInt32(228380) <> 0) = ResourceReader.ReadInt32(228384)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax2, "", ResourceReader.ReadInt32(228388) <> 0) = ResourceReader.ReadInt32(228392), 1, 0) = ResourceReader.ReadInt32(228396))
-                If test Then faxes = DayHolder.Invoke("", RecordStore.Product.Fax2)
+                test = (SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(228380) <> 0) = ResourceReader.ReadInt32(228384)) And (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(228388) <> 0) = ResourceReader.ReadInt32(228392), 1, 0) = ResourceReader.ReadInt32(228396))
+                If test Then faxes = DayHolder.Invoke("", RecordStore.Product.Email)
             End If
         End If
 
@@ -172,7 +172,7 @@ Partial Public Class arReceiptNormal1
         ' city, post code, region, then phones.
         test = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(228400))
         If test Then
-            condition = (SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.PostCode), StringTable2.GetString(109006), ResourceReader.ReadInt32(228404) <> 0) = ResourceReader.ReadInt32(228408))
+            condition = (SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.PostalCode), StringTable2.GetString(109006), ResourceReader.ReadInt32(228404) <> 0) = ResourceReader.ReadInt32(228408))
             If condition Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(228412))
                 parts(ResourceReader.ReadInt32(228416)) = ""
@@ -180,7 +180,7 @@ Partial Public Class arReceiptNormal1
                 parts(ResourceReader.ReadInt32(228424)) = StringTable2.GetString(69591)
                 parts(ResourceReader.ReadInt32(228428)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(228432)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(228436)) = SelfHolder042.Invoke(RecordStore.Product.PostCode)
+                parts(ResourceReader.ReadInt32(228436)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(228440)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(228444)) = SelfHolder042.Invoke(RecordStore.Product.Region)
                 parts(ResourceReader.ReadInt32(228448)) = StringTable2.GetString(130359)
@@ -193,7 +193,7 @@ Partial Public Class arReceiptNormal1
                 parts(ResourceReader.ReadInt32(228468)) = StringTable2.GetString(69574)
                 parts(ResourceReader.ReadInt32(228472)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(228476)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(228480)) = SelfHolder042.Invoke(RecordStore.Product.PostCode)
+                parts(ResourceReader.ReadInt32(228480)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(228484)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(228488)) = SelfHolder042.Invoke(RecordStore.Product.Region)
                 parts(ResourceReader.ReadInt32(228492)) = StringTable2.GetString(130359)
@@ -207,7 +207,7 @@ Partial Public Class arReceiptNormal1
             parts(ResourceReader.ReadInt32(228512)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(228516)) = SelfHolder042.Invoke(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(228520)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(228524)) = SelfHolder042.Invoke(RecordStore.Product.PostCode)
+            parts(ResourceReader.ReadInt32(228524)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
             parts(ResourceReader.ReadInt32(228528)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(228532)) = SelfHolder042.Invoke(RecordStore.Product.Region)
             parts(ResourceReader.ReadInt32(228536)) = StringTable2.GetString(130359)
@@ -215,12 +215,12 @@ Partial Public Class arReceiptNormal1
             ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(parts))
         End If
 
-        test = (If(SlotHolder106.Invoke(RecordStore.Product.Fax1, "", ResourceReader.ReadInt32(228544) <> 0) = ResourceReader.ReadInt32(228548), 1, 0) = ResourceReader.ReadInt32(228552)) Or (If(SlotHolder106.Invoke(RecordStore.Product.Fax2, "", ResourceReader.ReadInt32(228556) <> 0) = ResourceReader.ReadInt32(228560), 1, 0) = ResourceReader.ReadInt32(228564))
+        test = (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(228544) <> 0) = ResourceReader.ReadInt32(228548), 1, 0) = ResourceReader.ReadInt32(228552)) Or (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(228556) <> 0) = ResourceReader.ReadInt32(228560), 1, 0) = ResourceReader.ReadInt32(228564))
         ' Fax text is appended to the address text already set above, so this must stay after the
         ' address is built. It runs when either fax test passes. faxes stays empty when none of
         ' the three fax branches matched.
         If test Then ProtectedSelfHolder040.Apply(txtAddress, InstanceHolder095.Invoke(TextConverter.Apply(txtAddress), StringTable2.GetString(130359), faxes))
-        ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", RecordStore.Product.VatNumber))
+        ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", RecordStore.Product.TaxNumber))
 
         With ReportContext.ActiveDocument.InvoiceDetail
             ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))

@@ -71,10 +71,10 @@ Partial Public Class arReceiptNormal3
             End If
 
             If RecordStore.Product.ShowLogo Then
-                If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFileName) Then
+                If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                     ' Each detail format loads a new image from the file. A file that exists but
                     ' is not a valid image still throws.
-                    Me.picLogo.Image = System.Drawing.Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFileName)
+                    Me.picLogo.Image = System.Drawing.Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                     Me.picLogo.Visible = True
                 Else
                     Me.picLogo.Visible = False
@@ -84,7 +84,7 @@ Partial Public Class arReceiptNormal3
             End If
 
             If RecordStore.Product.ShowCaption Then
-                Me.lblCaption.Text = StringTable2.GetString(303845) & RecordStore.Product.CaptionText & StringTable2.GetString(24774)
+                Me.lblCaption.Text = StringTable2.GetString(303845) & RecordStore.Product.Caption & StringTable2.GetString(24774)
                 Me.lblCaption.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(233748))
             End If
 

@@ -35,12 +35,12 @@ Partial Public Class arReceiptNormal3
 
         ' The logo path joins DatabaseModule.MessageText with the product's LogoFileName. The
         ' same join is repeated at 38, so both places must name the same file.
-        flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
+        flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim condition As Boolean
         If flag Then
             condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If condition Then
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(233760) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -183,7 +183,7 @@ Partial Public Class arReceiptNormal3
                 ' SelfHolder042 first.
                 parts(ResourceReader.ReadInt32(234108)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(234112)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(234116)) = SelfHolder042.Execute(RecordStore.Product.ZipCode)
+                parts(ResourceReader.ReadInt32(234116)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(234120)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(234124)) = SelfHolder042.Execute(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(234128)) = StringTable2.GetString(69588)
@@ -196,7 +196,7 @@ Partial Public Class arReceiptNormal3
                 parts(ResourceReader.ReadInt32(234148)) = ""
                 parts(ResourceReader.ReadInt32(234152)) = SelfHolder042.Execute(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(234156)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(234160)) = SelfHolder042.Execute(RecordStore.Product.ZipCode)
+                parts(ResourceReader.ReadInt32(234160)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(234164)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(234168)) = SelfHolder042.Execute(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(234172)) = StringTable2.GetString(69588)
@@ -210,7 +210,7 @@ Partial Public Class arReceiptNormal3
             parts(ResourceReader.ReadInt32(234192)) = ""
             parts(ResourceReader.ReadInt32(234196)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(234200)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(234204)) = SelfHolder042.Execute(RecordStore.Product.ZipCode)
+            parts(ResourceReader.ReadInt32(234204)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
             parts(ResourceReader.ReadInt32(234208)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(234212)) = SelfHolder042.Execute(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(234216)) = StringTable2.GetString(69588)
@@ -224,7 +224,7 @@ Partial Public Class arReceiptNormal3
         ' The web line is added to the text txtCompanyAddress holds at this point, so this has
         ' to follow the address block above. Running it twice would add companyWeb twice.
         If condition Then ProtectedSelfHolder040.Invoke(txtCompanyAddress, InstanceHolder095.Execute(TextConverter.Invoke(txtCompanyAddress), StringTable2.GetString(130359), companyWeb))
-        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Execute("", RecordStore.Product.TaxId))
+        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Execute("", RecordStore.Product.TaxNumber))
 
         ' From here on the invoice form is read through this local instead of the full
         ' ReportContext chain.

@@ -111,12 +111,12 @@ Partial Public Class arReceiptTax5x9
             End With
         End If
 
-        If RecordStore.Defaults.ShowLogo Then
+        If RecordStore.Product.ShowLogo Then
             ' The logo path is the prefix joined directly to the file name with no separator, so
             ' the prefix must end with one. Image.FromFile keeps the file open until the image is
             ' disposed.
-            If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName) Then
-                Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName)
+            If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
+                Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                 Me.picLogo.Visible = ResourceReader.ReadInt32(237076) <> 0
             Else
                 Me.picLogo.Visible = ResourceReader.ReadInt32(237080) <> 0

@@ -92,7 +92,7 @@ Partial Public Class arReceiptTax5x9
         End If
 
         'Company logo
-        blnFlag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
+        blnFlag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         ' blnFlag is reused here. Its heading value is no longer read after the Select blocks.
         Dim blnCheck As Boolean
         If blnFlag Then
@@ -100,7 +100,7 @@ Partial Public Class arReceiptTax5x9
             If blnCheck Then
                 ' The path passed to SelfHolder013 is the same expression that SlotHolder115
                 ' tested just above. Keep the two in step if the logo location changes.
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ConstantTable.ReadInt32(237300) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -142,7 +142,7 @@ Partial Public Class arReceiptTax5x9
         End If
 
         'Company name
-        blnCheck = If(SlotHolder106.Apply(RecordStore.Product.CompanyTagline, "", ConstantTable.ReadInt32(237352) <> 0) = ConstantTable.ReadInt32(237356), 1, 0) = ConstantTable.ReadInt32(237360)
+        blnCheck = If(SlotHolder106.Apply(RecordStore.Product.Tagline, "", ConstantTable.ReadInt32(237352) <> 0) = ConstantTable.ReadInt32(237356), 1, 0) = ConstantTable.ReadInt32(237360)
         If blnCheck Then
             ' The five slots are written through indexes read from ConstantTable. The length
             ' read here must cover every one of them, or the assignments throw
@@ -151,7 +151,7 @@ Partial Public Class arReceiptTax5x9
             arrText(ConstantTable.ReadInt32(237368)) = ""
             arrText(ConstantTable.ReadInt32(237372)) = SelfHolder042.Apply(RecordStore.Product.CompanyName)
             arrText(ConstantTable.ReadInt32(237376)) = StringTable2.GetString(344)
-            arrText(ConstantTable.ReadInt32(237380)) = RecordStore.Product.CompanyTagline
+            arrText(ConstantTable.ReadInt32(237380)) = RecordStore.Product.Tagline
             arrText(ConstantTable.ReadInt32(237384)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Apply(arrText))
         Else
@@ -160,9 +160,9 @@ Partial Public Class arReceiptTax5x9
 
         'Phone numbers
         strPhone = String.Empty
-        ' ShowContactLabels chooses between two prefix sets: 295710/295725/295746 or
+        ' UseLocalLabels chooses between two prefix sets: 295710/295725/295746 or
         ' 295765/295780/295797.
-        blnCheck = If(RecordStore.Product.ShowContactLabels, 1, 0) = ConstantTable.ReadInt32(237388)
+        blnCheck = If(RecordStore.Product.UseLocalLabels, 1, 0) = ConstantTable.ReadInt32(237388)
         If blnCheck Then
             ' VB And does not short-circuit, so both SlotHolder106 calls always run, even when
             ' the first result already settles the test.
@@ -213,7 +213,7 @@ Partial Public Class arReceiptTax5x9
         End If
 
         'Company address
-        blnCheck = If(RecordStore.Product.ShowContactLabels, 1, 0) = ConstantTable.ReadInt32(237584)
+        blnCheck = If(RecordStore.Product.UseLocalLabels, 1, 0) = ConstantTable.ReadInt32(237584)
         If blnCheck Then
             ' City is compared against string 109006. The result only picks which separator
             ' strings are used between the address parts.
@@ -223,29 +223,29 @@ Partial Public Class arReceiptTax5x9
                 ' eleven assignments, so the length must allow for all of them.
                 arrText = StringArrayFactory.CreateStringArray(ConstantTable.ReadInt32(237596))
                 arrText(ConstantTable.ReadInt32(237600)) = ""
-                arrText(ConstantTable.ReadInt32(237604)) = RecordStore.Product.Address1
-                ' The two ShowContactLabels layouts differ only in the separators after
-                ' Address1 and Address2 (69591/69588 here, 69574/69581 below). The layout
+                arrText(ConstantTable.ReadInt32(237604)) = RecordStore.Product.Address
+                ' The two UseLocalLabels layouts differ only in the separators after
+                ' Address and Area (69591/69588 here, 69574/69581 below). The layout
                 ' without labels uses 69588 throughout.
                 arrText(ConstantTable.ReadInt32(237608)) = StringTable2.GetString(69591)
-                arrText(ConstantTable.ReadInt32(237612)) = SelfHolder042.Apply(RecordStore.Product.Address2)
+                arrText(ConstantTable.ReadInt32(237612)) = SelfHolder042.Apply(RecordStore.Product.Area)
                 arrText(ConstantTable.ReadInt32(237616)) = StringTable2.GetString(69588)
                 arrText(ConstantTable.ReadInt32(237620)) = SelfHolder042.Apply(RecordStore.Product.City)
                 arrText(ConstantTable.ReadInt32(237624)) = StringTable2.GetString(69588)
-                arrText(ConstantTable.ReadInt32(237628)) = SelfHolder042.Apply(RecordStore.Product.State)
+                arrText(ConstantTable.ReadInt32(237628)) = SelfHolder042.Apply(RecordStore.Product.Country)
                 arrText(ConstantTable.ReadInt32(237632)) = StringTable2.GetString(130359)
                 arrText(ConstantTable.ReadInt32(237636)) = strPhone
                 ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Apply(arrText))
             Else
                 arrText = StringArrayFactory.CreateStringArray(ConstantTable.ReadInt32(237640))
                 arrText(ConstantTable.ReadInt32(237644)) = ""
-                arrText(ConstantTable.ReadInt32(237648)) = SelfHolder042.Apply(RecordStore.Product.Address1)
+                arrText(ConstantTable.ReadInt32(237648)) = SelfHolder042.Apply(RecordStore.Product.Address)
                 arrText(ConstantTable.ReadInt32(237652)) = StringTable2.GetString(69574)
-                arrText(ConstantTable.ReadInt32(237656)) = SelfHolder042.Apply(RecordStore.Product.Address2)
+                arrText(ConstantTable.ReadInt32(237656)) = SelfHolder042.Apply(RecordStore.Product.Area)
                 arrText(ConstantTable.ReadInt32(237660)) = StringTable2.GetString(69581)
                 arrText(ConstantTable.ReadInt32(237664)) = SelfHolder042.Apply(RecordStore.Product.City)
                 arrText(ConstantTable.ReadInt32(237668)) = StringTable2.GetString(69588)
-                arrText(ConstantTable.ReadInt32(237672)) = SelfHolder042.Apply(RecordStore.Product.State)
+                arrText(ConstantTable.ReadInt32(237672)) = SelfHolder042.Apply(RecordStore.Product.Country)
                 arrText(ConstantTable.ReadInt32(237676)) = StringTable2.GetString(130359)
                 arrText(ConstantTable.ReadInt32(237680)) = strPhone
                 ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Apply(arrText))
@@ -253,13 +253,13 @@ Partial Public Class arReceiptTax5x9
         Else
             arrText = StringArrayFactory.CreateStringArray(ConstantTable.ReadInt32(237684))
             arrText(ConstantTable.ReadInt32(237688)) = ""
-            arrText(ConstantTable.ReadInt32(237692)) = RecordStore.Product.Address1
+            arrText(ConstantTable.ReadInt32(237692)) = RecordStore.Product.Address
             arrText(ConstantTable.ReadInt32(237696)) = StringTable2.GetString(69588)
-            arrText(ConstantTable.ReadInt32(237700)) = SelfHolder042.Apply(RecordStore.Product.Address2)
+            arrText(ConstantTable.ReadInt32(237700)) = SelfHolder042.Apply(RecordStore.Product.Area)
             arrText(ConstantTable.ReadInt32(237704)) = StringTable2.GetString(69588)
             arrText(ConstantTable.ReadInt32(237708)) = SelfHolder042.Apply(RecordStore.Product.City)
             arrText(ConstantTable.ReadInt32(237712)) = StringTable2.GetString(69588)
-            arrText(ConstantTable.ReadInt32(237716)) = SelfHolder042.Apply(RecordStore.Product.State)
+            arrText(ConstantTable.ReadInt32(237716)) = SelfHolder042.Apply(RecordStore.Product.Country)
             arrText(ConstantTable.ReadInt32(237720)) = StringTable2.GetString(130359)
             arrText(ConstantTable.ReadInt32(237724)) = strPhone
             ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Apply(arrText))

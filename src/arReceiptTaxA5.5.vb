@@ -149,7 +149,7 @@ Partial Public Class arReceiptTaxA5
         ' The subtitle is compared with an empty string by SlotHolder106. The result decides
         ' whether txtCompanyName gets the multi-part form built from parts or just the company
         ' name.
-        check = If(SlotHolder106.Call(RecordStore.Product.CompanySubtitle, "", ResourceReader.ReadInt32(281236) <> 0) = ResourceReader.ReadInt32(281240), 1, 0) = ResourceReader.ReadInt32(281244)
+        check = If(SlotHolder106.Call(RecordStore.Product.Tagline, "", ResourceReader.ReadInt32(281236) <> 0) = ResourceReader.ReadInt32(281240), 1, 0) = ResourceReader.ReadInt32(281244)
         If check Then
             ' The array size and every slot index come from ResourceReader, so the order of
             ' these assignments does not set the printed order.
@@ -157,7 +157,7 @@ Partial Public Class arReceiptTaxA5
             parts(ResourceReader.ReadInt32(281252)) = ""
             parts(ResourceReader.ReadInt32(281256)) = SelfHolder042.Call(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(281260)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(281264)) = RecordStore.Product.CompanySubtitle
+            parts(ResourceReader.ReadInt32(281264)) = RecordStore.Product.Tagline
             parts(ResourceReader.ReadInt32(281268)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Call(parts))
         Else
@@ -168,9 +168,9 @@ Partial Public Class arReceiptTaxA5
         ' Starts empty, so when neither the registration nor the license number passes the
         ' checks below, the address ends with an empty slot.
         registrationText = String.Empty
-        ' ShowLabels picks between two sets of caption strings. The decision tree under each
+        ' UseLocalLabels picks between two sets of caption strings. The decision tree under each
         ' set is the same: both numbers, registration only, or license only.
-        check = If(RecordStore.Product.ShowLabels, 1, 0) = ResourceReader.ReadInt32(281272)
+        check = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(281272)
         If check Then
             flag = If(SlotHolder106.Call(RecordStore.Product.RegistrationNo, "", ResourceReader.ReadInt32(281276) <> 0) = ResourceReader.ReadInt32(281280), 1, 0) = ResourceReader.ReadInt32(281284) And If(SlotHolder106.Call(RecordStore.Product.LicenseNo, "", ResourceReader.ReadInt32(281288) <> 0) = ResourceReader.ReadInt32(281292), 1, 0) = ResourceReader.ReadInt32(281296)
             If flag Then
@@ -208,7 +208,7 @@ Partial Public Class arReceiptTaxA5
         End If
         ' registrationText must be complete before this point, because each address variant
         ' below places it in its last slot.
-        check = If(RecordStore.Product.ShowLabels, 1, 0) = ResourceReader.ReadInt32(281468)
+        check = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(281468)
         If check Then
             ' With labels, the city is compared with string 109006, and the result picks which
             ' separators go between the address lines.
@@ -216,11 +216,11 @@ Partial Public Class arReceiptTaxA5
             If flag Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(281480))
                 parts(ResourceReader.ReadInt32(281484)) = ""
-                ' This branch and the unlabelled one pass AddressLine1 unchanged, while the
+                ' This branch and the unlabelled one pass Address unchanged, while the
                 ' other labelled branch passes it through SelfHolder042.
-                parts(ResourceReader.ReadInt32(281488)) = RecordStore.Product.AddressLine1
+                parts(ResourceReader.ReadInt32(281488)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(281492)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(281496)) = SelfHolder042.Call(RecordStore.Product.AddressLine2)
+                parts(ResourceReader.ReadInt32(281496)) = SelfHolder042.Call(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(281500)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(281504)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(281508)) = StringTable2.GetString(69588)
@@ -231,9 +231,9 @@ Partial Public Class arReceiptTaxA5
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(281524))
                 parts(ResourceReader.ReadInt32(281528)) = ""
-                parts(ResourceReader.ReadInt32(281532)) = SelfHolder042.Call(RecordStore.Product.AddressLine1)
+                parts(ResourceReader.ReadInt32(281532)) = SelfHolder042.Call(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(281536)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(281540)) = SelfHolder042.Call(RecordStore.Product.AddressLine2)
+                parts(ResourceReader.ReadInt32(281540)) = SelfHolder042.Call(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(281544)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(281548)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(281552)) = StringTable2.GetString(69588)
@@ -245,9 +245,9 @@ Partial Public Class arReceiptTaxA5
         Else
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(281568))
             parts(ResourceReader.ReadInt32(281572)) = ""
-            parts(ResourceReader.ReadInt32(281576)) = RecordStore.Product.AddressLine1
+            parts(ResourceReader.ReadInt32(281576)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(281580)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(281584)) = SelfHolder042.Call(RecordStore.Product.AddressLine2)
+            parts(ResourceReader.ReadInt32(281584)) = SelfHolder042.Call(RecordStore.Product.Area)
             parts(ResourceReader.ReadInt32(281588)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(281592)) = SelfHolder042.Call(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(281596)) = StringTable2.GetString(69588)

@@ -15,6 +15,10 @@ Friend NotInheritable Class ReceiptHolder
         Return Invoke(list)
     End Function
 
+    Friend Shared Function ToInt32(ByVal list As Object) As Integer
+        Return Invoke(list)
+    End Function
+
     Friend Shared Function ToInt(ByVal list As Object) As Integer
         Return Invoke(list)
     End Function

@@ -57,6 +57,8 @@ Namespace Global.Support
             Public BarcodeSettings As String
             ''' <summary>The logo's file name, under the program's data folder.</summary>
             Public LogoFile As String
+            ''' <summary>Whether the receipts print the customer's previous balance.</summary>
+            Public ShowPreviousDue As Boolean
         End Structure
 
         Public Structure ReceiptRecord
@@ -162,6 +164,12 @@ Namespace Global.Support
             ''' </summary>
             Public CompanyName, Website, Street, Area, Provincia, LogoFile, StampFile, SealFile, BookPageTag, Mode, HeaderLine1, HeaderLine2, HeaderText1, HeaderText2, BillHeader1, BillHeader2, BillFooter1, FooterText, FooterMessage, BelriRiaware, Pie, ReceiptNote, ReceiptNotes, RegistryNote As String
             Public SlipFormat, PaperSizeOption, DiscountMode, ReceiptMode, RetentionMode As Integer
+            ''' <summary>
+            ''' The company's further details that the receipts print. UseLocalLabels picks the local
+            ''' caption set for the phone numbers and the address layout.
+            ''' </summary>
+            Public Mobile, CompanyNameEnglish, TradeName, Tagline, SignatureFile, LegalForm, LicenseNo, RegistrationNo, ContactLine As String
+            Public UseLocalLabels, ShowSignature, ShowCaption, ShowPaymentDate, IsInternational As Boolean
             Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
         End Structure
     End Module
