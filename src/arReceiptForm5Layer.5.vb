@@ -17,7 +17,7 @@ Partial Public Class arReceiptForm5Layer
             ' The configured logo file is loaded only when chkShowLogo on the open invoice
             ' detail screen is checked. Otherwise the fallback branch below runs, even though
             ' the file test passed.
-            condition = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            condition = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If condition Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(221464) <> 0)
@@ -207,41 +207,41 @@ Partial Public Class arReceiptForm5Layer
 
         ' Invoice detail fields
         invoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Apply(txtCustomerName, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtCustomerName)))
-        ProtectedSelfHolder040.Apply(txtCustomerAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtCustomerAddress))))
-        ProtectedSelfHolder040.Apply(txtCustomerCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtCustomerCity))))
-        ProtectedSelfHolder040.Apply(txtCustomerState, DayHolder.Invoke("", Holder045.Apply(invoiceDetail.txtState)))
+        ProtectedSelfHolder040.Apply(txtCustomerName, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerNameTextBox)))
+        ProtectedSelfHolder040.Apply(txtCustomerAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerAddressTextBox))))
+        ProtectedSelfHolder040.Apply(txtCustomerCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerAmphurTextBox))))
+        ProtectedSelfHolder040.Apply(txtCustomerState, DayHolder.Invoke("", Holder045.Apply(invoiceDetail._customerProvinceTextBox)))
         ' txtCustomerAddress2 is assigned only when this test passes. Otherwise it keeps
         ' whatever text the layout already holds.
-        condition = SlotHolder078.Invoke(PloverHolder.Apply(invoiceDetail.txtCustomerAddress), ResourceReader.ReadInt32(221932), ResourceReader.ReadInt32(221936) <> 0)
+        condition = SlotHolder078.Invoke(PloverHolder.Apply(invoiceDetail._customerAddressTextBox), ResourceReader.ReadInt32(221932), ResourceReader.ReadInt32(221936) <> 0)
         If condition Then
-            ProtectedSelfHolder040.Apply(txtCustomerAddress2, Holder045.Apply(invoiceDetail.txtCompanyAddress))
+            ProtectedSelfHolder040.Apply(txtCustomerAddress2, Holder045.Apply(invoiceDetail._addressTextBox))
         End If
-        ProtectedSelfHolder040.Apply(txtCustomerPhone, DayHolder.Invoke("", Holder045.Apply(invoiceDetail.txtPhone)))
-        condition = If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtMobile)), "", ResourceReader.ReadInt32(221940) <> 0) = ResourceReader.ReadInt32(221944), 1, 0) = ResourceReader.ReadInt32(221948)
+        ProtectedSelfHolder040.Apply(txtCustomerPhone, DayHolder.Invoke("", Holder045.Apply(invoiceDetail._customerPhoneTextBox)))
+        condition = If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerPhoneTextBox)), "", ResourceReader.ReadInt32(221940) <> 0) = ResourceReader.ReadInt32(221944), 1, 0) = ResourceReader.ReadInt32(221948)
         If condition Then
             ' Reads txtCustomerPhone back, so it has to follow the assignment above, or the
             ' mobile number would be appended to stale text.
-            ProtectedSelfHolder040.Apply(txtCustomerPhone, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerPhone), StringTable2.GetString(326948), SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtMobile))))
+            ProtectedSelfHolder040.Apply(txtCustomerPhone, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerPhone), StringTable2.GetString(326948), SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerPhoneTextBox))))
         End If
-        ProtectedSelfHolder040.Apply(txtInvoiceNo, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtBillNo)))
-        ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtReference)))
+        ProtectedSelfHolder040.Apply(txtInvoiceNo, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._invoiceIdTextBox)))
+        ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._referenceDocTextBox)))
         ' Both dates are formatted with a Microsoft.VisualBasic DateFormat read from
         ' resources. The invoice date passes through extra conversions before formatting, and
         ' the due date does not, so a change to one does not carry over to the other.
-        ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(221952), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpDueDate), CType(ResourceReader.ReadInt32(221956), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceDetail._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(221952), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceDetail._dateDuePicker), CType(ResourceReader.ReadInt32(221956), DateFormat))))
 
         ' The display flag for each date comes from its checkbox on the invoice detail screen.
         ' Both outcomes read their flag from resources, so the checkbox decides which value is
         ' applied.
-        condition = BoolConverter.Apply(invoiceDetail.chkInvoiceDate)
+        condition = BoolConverter.Apply(invoiceDetail._dateInvoiceCheckBox)
         If condition Then
             Holder009.Apply(txtInvoiceDate, ResourceReader.ReadInt32(221960) <> 0)
         Else
             Holder009.Apply(txtInvoiceDate, ResourceReader.ReadInt32(221964) <> 0)
         End If
-        condition = BoolConverter.Apply(invoiceDetail.chkDueDate)
+        condition = BoolConverter.Apply(invoiceDetail._dateDueCheckBox)
         If condition Then
             Holder009.Apply(txtDueDate, ResourceReader.ReadInt32(221968) <> 0)
         Else

@@ -37,7 +37,7 @@ Partial Public Class arReceiptForm6Layer
 		' txtHeading, txtAddress and txtCaption from its own stored values. A layout change must
 		' therefore be repeated in every branch.
 		If blnCheck Then
-			blnResult = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkPrintLogo)
+			blnResult = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
 			If blnResult Then
 				InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
 				Holder009.Apply(picLogo, ResourceReader.ReadInt32(222968) <> 0)
@@ -217,25 +217,25 @@ Partial Public Class arReceiptForm6Layer
 		' be Nothing when this section formats, or the first member access throws
 		' NullReferenceException.
 		frmInvoice = ReportContext.ActiveDocument.InvoiceDetail
-		ProtectedSelfHolder040.Apply(txtNumber, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtNumber)))
-		ProtectedSelfHolder040.Apply(txtParty, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtParty))))
-		ProtectedSelfHolder040.Apply(txtPartyDetail, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtPartyDetail))))
-		ProtectedSelfHolder040.Apply(txtTotal, DayHolder.Invoke("", Holder045.Apply(frmInvoice.txtAmount)))
+		ProtectedSelfHolder040.Apply(txtNumber, SelfHolder042.Invoke(Holder045.Apply(frmInvoice._invoiceIdTextBox)))
+		ProtectedSelfHolder040.Apply(txtParty, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice._customerNameTextBox))))
+		ProtectedSelfHolder040.Apply(txtPartyDetail, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice._customerAddressTextBox))))
+		ProtectedSelfHolder040.Apply(txtTotal, DayHolder.Invoke("", Holder045.Apply(frmInvoice._grandTotalTextBox)))
 		' txtPartyAddress is written only when the test on txtParty passes. Otherwise this handler
 		' leaves it untouched.
-		blnResult = SlotHolder078.Invoke(PloverHolder.Apply(frmInvoice.txtParty), ResourceReader.ReadInt32(223452), ResourceReader.ReadInt32(223456) <> 0)
-		If blnResult Then ProtectedSelfHolder040.Apply(txtPartyAddress, Holder045.Apply(frmInvoice.txtAddress))
-		ProtectedSelfHolder040.Apply(txtPaymentMode, DayHolder.Invoke("", Holder045.Apply(frmInvoice.txtMode)))
-		ProtectedSelfHolder040.Apply(txtBankName, DayHolder.Invoke("", Holder045.Apply(frmInvoice.txtBank)))
-		ProtectedSelfHolder040.Apply(txtNarration, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtDescription)))
-		ProtectedSelfHolder040.Apply(txtWords, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtWords)))
+		blnResult = SlotHolder078.Invoke(PloverHolder.Apply(frmInvoice._customerNameTextBox), ResourceReader.ReadInt32(223452), ResourceReader.ReadInt32(223456) <> 0)
+		If blnResult Then ProtectedSelfHolder040.Apply(txtPartyAddress, Holder045.Apply(frmInvoice._customerAddressTextBox))
+		ProtectedSelfHolder040.Apply(txtPaymentMode, DayHolder.Invoke("", Holder045.Apply(frmInvoice._payMethodComboBox)))
+		ProtectedSelfHolder040.Apply(txtBankName, DayHolder.Invoke("", Holder045.Apply(frmInvoice._bankComboBox)))
+		ProtectedSelfHolder040.Apply(txtNarration, SelfHolder042.Invoke(Holder045.Apply(frmInvoice._remarkTextBox)))
+		ProtectedSelfHolder040.Apply(txtWords, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtAmountInWords)))
 		' The entry date passes through several conversions before formatting, while the cheque
 		' date is formatted directly. The two can therefore differ in form for the same day.
-		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(frmInvoice.dtpDate)))), ResourceReader.ReadInt32(223460))))
-		ProtectedSelfHolder040.Apply(txtChequeDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(frmInvoice.dtpChequeDate), ResourceReader.ReadInt32(223464))))
+		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(frmInvoice._dateInvoicePicker)))), ResourceReader.ReadInt32(223460))))
+		ProtectedSelfHolder040.Apply(txtChequeDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(frmInvoice._datePaidPicker), ResourceReader.ReadInt32(223464))))
 
 		' chkShowDate picks which of two stored flags is passed to Holder009 for txtDate.
-		blnResult = BoolConverter.Apply(frmInvoice.chkShowDate)
+		blnResult = BoolConverter.Apply(frmInvoice._dateInvoiceCheckBox)
 		If blnResult Then
 			Holder009.Apply(txtDate, ResourceReader.ReadInt32(223468) <> 0)
 		Else

@@ -15,7 +15,7 @@ Partial Public Class arReceiptNormal
         Dim invoiceForm As frmInvoiceDetail
 
         'receipt title
-        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkUseCustomTitle), 1, 0) = ResourceReader.ReadInt32(225456)
+        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(225456)
         ' Only receipt types 0 and 1 are handled; any other type leaves txtReceiptTitle with its
         ' layout text. In the second branch, both types take the same custom title from
         ' txtCustomTitle.
@@ -44,7 +44,7 @@ Partial Public Class arReceiptNormal
         ' values only on these fallback paths. When the stored logo is shown, they keep their
         ' layout values.
         If flag Then
-            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If condition Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(225460) <> 0)
@@ -82,7 +82,7 @@ Partial Public Class arReceiptNormal
         End If
 
         'customer info
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboLayout)
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._printFormatComboBox)
             ' Layouts 0 and 2 may fill txtCustomerInfo, while layouts 1 and 3 only pass it to
             ' Holder009. Any other layout leaves the field untouched.
             Case 0, 2
@@ -228,75 +228,75 @@ Partial Public Class arReceiptNormal
 
         'receipt details
         invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtCustomerName)))
+        ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Run(Holder045.Invoke(invoiceForm._customerNameTextBox)))
         ' The signature line reuses the customer name, so a change to the name source here affects
         ' both fields.
-        ClosingHolder.Invoke(txtCustomerSignature, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtCustomerName)))
+        ClosingHolder.Invoke(txtCustomerSignature, SelfHolder042.Run(Holder045.Invoke(invoiceForm._customerNameTextBox)))
         ' When the amount test fails, the field is cleared to an empty string rather than left
         ' with its layout text.
-        condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm.txtAmount), ResourceReader.ReadInt32(225956), ResourceReader.ReadInt32(225960) <> 0)
+        condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm._grandTotalTextBox), ResourceReader.ReadInt32(225956), ResourceReader.ReadInt32(225960) <> 0)
         If condition Then
-            ProtectedSelfHolder040.Invoke(txtAmount, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtAmount)))
+            ProtectedSelfHolder040.Invoke(txtAmount, SelfHolder042.Run(Holder045.Invoke(invoiceForm._grandTotalTextBox)))
         Else
             ProtectedSelfHolder040.Invoke(txtAmount, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtReceiptNumber, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtReceiptNumber))))
-        ProtectedSelfHolder040.Invoke(txtPayer, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtPayerName)))
+        ProtectedSelfHolder040.Invoke(txtReceiptNumber, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(invoiceForm._invoiceIdTextBox))))
+        ProtectedSelfHolder040.Invoke(txtPayer, SelfHolder042.Run(Holder045.Invoke(invoiceForm._customerNameTextBox)))
 
         'notes
-        condition = If(SlotHolder106.Run(SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtNotes)), "", ResourceReader.ReadInt32(225964) <> 0) = ResourceReader.ReadInt32(225968), 1, 0) = ResourceReader.ReadInt32(225972)
+        condition = If(SlotHolder106.Run(SelfHolder042.Run(Holder045.Invoke(invoiceForm._remarkTextBox)), "", ResourceReader.ReadInt32(225964) <> 0) = ResourceReader.ReadInt32(225968), 1, 0) = ResourceReader.ReadInt32(225972)
         If condition Then
             Holder009.Invoke(lblNotes, ResourceReader.ReadInt32(225976) <> 0)
             Holder009.Invoke(txtNotes, ResourceReader.ReadInt32(225980) <> 0)
-            ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtNotes))))
+            ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(invoiceForm._remarkTextBox))))
         Else
             Holder009.Invoke(lblNotes, ResourceReader.ReadInt32(225984) <> 0)
             Holder009.Invoke(txtNotes, ResourceReader.ReadInt32(225988) <> 0)
         End If
-        ProtectedSelfHolder040.Invoke(txtPurpose, DayHolder.Run("", Holder045.Invoke(invoiceForm.txtPurposeText)))
+        ProtectedSelfHolder040.Invoke(txtPurpose, DayHolder.Run("", Holder045.Invoke(invoiceForm._remarkTextBox)))
 
         'payment details
-        condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm.txtReceiptNumber), ResourceReader.ReadInt32(225992), ResourceReader.ReadInt32(225996) <> 0)
+        condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm._invoiceIdTextBox), ResourceReader.ReadInt32(225992), ResourceReader.ReadInt32(225996) <> 0)
         ' txtPaymentDetails is set from txtPaymentMethod only when the test on txtReceiptNumber
         ' passes. Every branch below reads txtPaymentDetails back and appends to it. When this
         ' line is skipped, they build on whatever text the field already held.
-        If condition Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(invoiceForm.txtPaymentMethod))
+        If condition Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(invoiceForm._payMethodComboBox))
         ' The branches append cheque number and bank name together, cheque number alone, or bank
         ' name alone, each after its own string-table label. When no branch appends anything, the
         ' text from the line above stays as it is.
-        condition = If(SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtChequeNumber), "", ResourceReader.ReadInt32(226000) <> 0) = ResourceReader.ReadInt32(226004), 1, 0) = ResourceReader.ReadInt32(226008) And If(SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtBankName), "", ResourceReader.ReadInt32(226012) <> 0) = ResourceReader.ReadInt32(226016), 1, 0) = ResourceReader.ReadInt32(226020)
+        condition = If(SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankRefTextBox), "", ResourceReader.ReadInt32(226000) <> 0) = ResourceReader.ReadInt32(226004), 1, 0) = ResourceReader.ReadInt32(226008) And If(SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankComboBox), "", ResourceReader.ReadInt32(226012) <> 0) = ResourceReader.ReadInt32(226016), 1, 0) = ResourceReader.ReadInt32(226020)
         If condition Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(226024))
             parts(ResourceReader.ReadInt32(226028)) = TextConverter.Invoke(txtPaymentDetails)
             parts(ResourceReader.ReadInt32(226032)) = StringTable2.GetString(327459)
-            parts(ResourceReader.ReadInt32(226036)) = Holder045.Invoke(invoiceForm.txtChequeNumber)
+            parts(ResourceReader.ReadInt32(226036)) = Holder045.Invoke(invoiceForm._bankRefTextBox)
             parts(ResourceReader.ReadInt32(226040)) = StringTable2.GetString(327476)
-            parts(ResourceReader.ReadInt32(226044)) = Holder045.Invoke(invoiceForm.txtBankName)
+            parts(ResourceReader.ReadInt32(226044)) = Holder045.Invoke(invoiceForm._bankComboBox)
             ProtectedSelfHolder040.Invoke(txtPaymentDetails, SharedHolder031.Run(parts))
         Else
-            condition = If(SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtChequeNumber), "", ResourceReader.ReadInt32(226048) <> 0) = ResourceReader.ReadInt32(226052), 1, 0) = ResourceReader.ReadInt32(226056) And SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtBankName), "", ResourceReader.ReadInt32(226060) <> 0) = ResourceReader.ReadInt32(226064)
+            condition = If(SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankRefTextBox), "", ResourceReader.ReadInt32(226048) <> 0) = ResourceReader.ReadInt32(226052), 1, 0) = ResourceReader.ReadInt32(226056) And SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankComboBox), "", ResourceReader.ReadInt32(226060) <> 0) = ResourceReader.ReadInt32(226064)
             If condition Then
-                ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Run(TextConverter.Invoke(txtPaymentDetails), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm.txtChequeNumber)))
+                ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Run(TextConverter.Invoke(txtPaymentDetails), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm._bankRefTextBox)))
             Else
-                condition = SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtChequeNumber), "", ResourceReader.ReadInt32(226068) <> 0) = ResourceReader.ReadInt32(226072) And If(SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtBankName), "", ResourceReader.ReadInt32(226076) <> 0) = ResourceReader.ReadInt32(226080), 1, 0) = ResourceReader.ReadInt32(226084)
+                condition = SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankRefTextBox), "", ResourceReader.ReadInt32(226068) <> 0) = ResourceReader.ReadInt32(226072) And If(SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankComboBox), "", ResourceReader.ReadInt32(226076) <> 0) = ResourceReader.ReadInt32(226080), 1, 0) = ResourceReader.ReadInt32(226084)
                 If condition Then
-                    ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Run(TextConverter.Invoke(txtPaymentDetails), StringTable2.GetString(327476), Holder045.Invoke(invoiceForm.txtBankName)))
+                    ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Run(TextConverter.Invoke(txtPaymentDetails), StringTable2.GetString(327476), Holder045.Invoke(invoiceForm._bankComboBox)))
                 Else
-                    condition = SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtChequeNumber), "", ResourceReader.ReadInt32(226088) <> 0) = ResourceReader.ReadInt32(226092) And SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtBankName), "", ResourceReader.ReadInt32(226096) <> 0) = ResourceReader.ReadInt32(226100)
+                    condition = SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankRefTextBox), "", ResourceReader.ReadInt32(226088) <> 0) = ResourceReader.ReadInt32(226092) And SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankComboBox), "", ResourceReader.ReadInt32(226096) <> 0) = ResourceReader.ReadInt32(226100)
                     If condition Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, TextConverter.Invoke(txtPaymentDetails))
                 End If
             End If
         End If
 
         'date and visibility options
-        ProtectedSelfHolder040.Invoke(txtDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(invoiceForm.dtpDate), CType(ResourceReader.ReadInt32(226104), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(invoiceForm._dateInvoicePicker), CType(ResourceReader.ReadInt32(226104), DateFormat))))
         condition = BoolConverter.Invoke(invoiceForm.chkShowSignature)
         If condition Then
             Holder009.Invoke(txtCustomerSignature, ResourceReader.ReadInt32(226108) <> 0)
         Else
             Holder009.Invoke(txtCustomerSignature, ResourceReader.ReadInt32(226112) <> 0)
         End If
-        condition = BoolConverter.Invoke(invoiceForm.chkShowDate)
+        condition = BoolConverter.Invoke(invoiceForm._dateInvoiceCheckBox)
         If condition Then
             Holder009.Invoke(txtDate, ResourceReader.ReadInt32(226116) <> 0)
             Holder009.Invoke(lblDate, ResourceReader.ReadInt32(226120) <> 0)

@@ -13,11 +13,11 @@ Partial Public Class arReceiptNormal1
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         Dim phones, faxes As String
         Dim parts() As String
-        Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkCustomTitle), 1, 0) = ResourceReader.ReadInt32(228068))
+        Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(228068))
         If condition Then
             ' Only cases 0 and 1 set a title. Any other cboTitleType value leaves txtTitle
             ' unchanged.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboTitleType)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
                 Case 0
                     TextSetter.Apply(txtTitle, StringTable2.GetString(61831))
                 Case 1
@@ -26,7 +26,7 @@ Partial Public Class arReceiptNormal1
         Else
             ' Both cases assign the same custom title, so cboTitleType only decides whether a
             ' title is set at all. Values other than 0 or 1 set none.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboTitleType)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
                 Case 0
                     TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                 Case 1
@@ -39,7 +39,7 @@ Partial Public Class arReceiptNormal1
         condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim test As Boolean
         If condition Then
-            test = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            test = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             ' The four company fields are set through InstanceHolder126 in every branch except
             ' this one. When the product logo is shown they keep the values they already have.
             If test Then
@@ -223,58 +223,58 @@ Partial Public Class arReceiptNormal1
         ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", RecordStore.Product.TaxNumber))
 
         With ReportContext.ActiveDocument.InvoiceDetail
-            ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
+            ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(._invoiceIdTextBox)))
             ' txtCancelledNumber always gets the invoice number. Whether it prints is decided by
             ' chkCancelled further down.
-            ClosingHolder.Apply(txtCancelledNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
-            test = SlotHolder078.Invoke(PloverHolder.Apply(.cboCustomer), ResourceReader.ReadInt32(228568), ResourceReader.ReadInt32(228572) <> 0)
+            ClosingHolder.Apply(txtCancelledNumber, SelfHolder042.Invoke(Holder045.Apply(._invoiceIdTextBox)))
+            test = SlotHolder078.Invoke(PloverHolder.Apply(._customerNameTextBox), ResourceReader.ReadInt32(228568), ResourceReader.ReadInt32(228572) <> 0)
             If test Then
-                ProtectedSelfHolder040.Apply(txtCustomerCode, SelfHolder042.Invoke(Holder045.Apply(.cboCustomer)))
+                ProtectedSelfHolder040.Apply(txtCustomerCode, SelfHolder042.Invoke(Holder045.Apply(._customerNameTextBox)))
             Else
                 ' Cleared explicitly so the code field never keeps text from an earlier formatting
                 ' of this section.
                 ProtectedSelfHolder040.Apply(txtCustomerCode, "")
             End If
-            ProtectedSelfHolder040.Apply(txtCustomerName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(.txtCustomerName))))
-            ProtectedSelfHolder040.Apply(txtCustomerStreet, SelfHolder042.Invoke(Holder045.Apply(.txtStreet)))
-            test = (If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(.txtDeliveryAddress)), "", ResourceReader.ReadInt32(228576) <> 0) = ResourceReader.ReadInt32(228580), 1, 0) = ResourceReader.ReadInt32(228584))
+            ProtectedSelfHolder040.Apply(txtCustomerName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(._customerNameTextBox))))
+            ProtectedSelfHolder040.Apply(txtCustomerStreet, SelfHolder042.Invoke(Holder045.Apply(._customerAddressTextBox)))
+            test = (If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(._customerAddressTextBox)), "", ResourceReader.ReadInt32(228576) <> 0) = ResourceReader.ReadInt32(228580), 1, 0) = ResourceReader.ReadInt32(228584))
             ' The delivery label and field are shown or hidden together. The field text is only
             ' rewritten when the delivery address passes the test.
             If test Then
                 Holder009.Apply(lblDeliveryAddress, ResourceReader.ReadInt32(228588) <> 0)
                 Holder009.Apply(txtDeliveryAddress, ResourceReader.ReadInt32(228592) <> 0)
-                ProtectedSelfHolder040.Apply(txtDeliveryAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(.txtDeliveryAddress))))
+                ProtectedSelfHolder040.Apply(txtDeliveryAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(._customerAddressTextBox))))
             Else
                 Holder009.Apply(lblDeliveryAddress, ResourceReader.ReadInt32(228596) <> 0)
                 Holder009.Apply(txtDeliveryAddress, ResourceReader.ReadInt32(228600) <> 0)
             End If
             ProtectedSelfHolder040.Apply(txtCustomerProfession, DayHolder.Invoke("", Holder045.Apply(.txtProfession)))
-            test = SlotHolder078.Invoke(PloverHolder.Apply(.txtCustomerName), ResourceReader.ReadInt32(228604), ResourceReader.ReadInt32(228608) <> 0)
+            test = SlotHolder078.Invoke(PloverHolder.Apply(._customerNameTextBox), ResourceReader.ReadInt32(228604), ResourceReader.ReadInt32(228608) <> 0)
             ' txtCustomerLocation is only set here when the test passes. The city and post code
             ' steps below read its current text back, so when this is skipped they build on
             ' whatever the control already holds.
-            If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, Holder045.Apply(.txtAddress))
+            If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, Holder045.Apply(._customerAddressTextBox))
             ' City and post code are appended with their own separators, covering both, city
             ' alone, or post code alone. The last branch keeps the text unchanged.
-            test = (If(SlotHolder106.Invoke(Holder045.Apply(.txtCity), "", ResourceReader.ReadInt32(228612) <> 0) = ResourceReader.ReadInt32(228616), 1, 0) = ResourceReader.ReadInt32(228620)) And (If(SlotHolder106.Invoke(Holder045.Apply(.txtPostCode), "", ResourceReader.ReadInt32(228624) <> 0) = ResourceReader.ReadInt32(228628), 1, 0) = ResourceReader.ReadInt32(228632))
+            test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228612) <> 0) = ResourceReader.ReadInt32(228616), 1, 0) = ResourceReader.ReadInt32(228620)) And (If(SlotHolder106.Invoke(Holder045.Apply(._customerPostCodeTextBox), "", ResourceReader.ReadInt32(228624) <> 0) = ResourceReader.ReadInt32(228628), 1, 0) = ResourceReader.ReadInt32(228632))
             If test Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(228636))
                 parts(ResourceReader.ReadInt32(228640)) = TextConverter.Apply(txtCustomerLocation)
                 parts(ResourceReader.ReadInt32(228644)) = StringTable2.GetString(327459)
-                parts(ResourceReader.ReadInt32(228648)) = Holder045.Apply(.txtCity)
+                parts(ResourceReader.ReadInt32(228648)) = Holder045.Apply(._customerAmphurTextBox)
                 parts(ResourceReader.ReadInt32(228652)) = StringTable2.GetString(327476)
-                parts(ResourceReader.ReadInt32(228656)) = Holder045.Apply(.txtPostCode)
+                parts(ResourceReader.ReadInt32(228656)) = Holder045.Apply(._customerPostCodeTextBox)
                 ProtectedSelfHolder040.Apply(txtCustomerLocation, SharedHolder031.Invoke(parts))
             Else
-                test = (If(SlotHolder106.Invoke(Holder045.Apply(.txtCity), "", ResourceReader.ReadInt32(228660) <> 0) = ResourceReader.ReadInt32(228664), 1, 0) = ResourceReader.ReadInt32(228668)) And (SlotHolder106.Invoke(Holder045.Apply(.txtPostCode), "", ResourceReader.ReadInt32(228672) <> 0) = ResourceReader.ReadInt32(228676))
+                test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228660) <> 0) = ResourceReader.ReadInt32(228664), 1, 0) = ResourceReader.ReadInt32(228668)) And (SlotHolder106.Invoke(Holder045.Apply(._customerPostCodeTextBox), "", ResourceReader.ReadInt32(228672) <> 0) = ResourceReader.ReadInt32(228676))
                 If test Then
-                    ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327459), Holder045.Apply(.txtCity)))
+                    ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327459), Holder045.Apply(._customerAmphurTextBox)))
                 Else
-                    test = (SlotHolder106.Invoke(Holder045.Apply(.txtCity), "", ResourceReader.ReadInt32(228680) <> 0) = ResourceReader.ReadInt32(228684)) And (If(SlotHolder106.Invoke(Holder045.Apply(.txtPostCode), "", ResourceReader.ReadInt32(228688) <> 0) = ResourceReader.ReadInt32(228692), 1, 0) = ResourceReader.ReadInt32(228696))
+                    test = (SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228680) <> 0) = ResourceReader.ReadInt32(228684)) And (If(SlotHolder106.Invoke(Holder045.Apply(._customerPostCodeTextBox), "", ResourceReader.ReadInt32(228688) <> 0) = ResourceReader.ReadInt32(228692), 1, 0) = ResourceReader.ReadInt32(228696))
                     If test Then
-                        ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327476), Holder045.Apply(.txtPostCode)))
+                        ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327476), Holder045.Apply(._customerPostCodeTextBox)))
                     Else
-                        test = (SlotHolder106.Invoke(Holder045.Apply(.txtCity), "", ResourceReader.ReadInt32(228700) <> 0) = ResourceReader.ReadInt32(228704)) And (SlotHolder106.Invoke(Holder045.Apply(.txtPostCode), "", ResourceReader.ReadInt32(228708) <> 0) = ResourceReader.ReadInt32(228712))
+                        test = (SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228700) <> 0) = ResourceReader.ReadInt32(228704)) And (SlotHolder106.Invoke(Holder045.Apply(._customerPostCodeTextBox), "", ResourceReader.ReadInt32(228708) <> 0) = ResourceReader.ReadInt32(228712))
                         ' This writes the control's own text back without change.
                         If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, TextConverter.Apply(txtCustomerLocation))
                     End If
@@ -282,10 +282,10 @@ Partial Public Class arReceiptNormal1
             End If
             ' The date layout comes from a resource integer cast to DateFormat, so changing that
             ' integer changes how the date prints.
-            ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(.dtpInvoiceDate), CType(ResourceReader.ReadInt32(228716), DateFormat))))
+            ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(._dateInvoicePicker), CType(ResourceReader.ReadInt32(228716), DateFormat))))
             ' Visibility of txtCancelledNumber is set on every pass, so it follows the current
             ' state of chkCancelled.
-            test = BoolConverter.Apply(.chkCancelled)
+            test = BoolConverter.Apply(.CancelledCheckBox)
             If test Then
                 Holder009.Apply(txtCancelledNumber, ResourceReader.ReadInt32(228720) <> 0)
             Else
@@ -293,7 +293,7 @@ Partial Public Class arReceiptNormal1
             End If
             ' The date text is filled in whether or not chkShowDate is checked. Only the
             ' visibility of the field and its label changes.
-            test = BoolConverter.Apply(.chkShowDate)
+            test = BoolConverter.Apply(._dateInvoiceCheckBox)
             If test Then
                 Holder009.Apply(txtInvoiceDate, ResourceReader.ReadInt32(228728) <> 0)
                 Holder009.Apply(lblInvoiceDate, ResourceReader.ReadInt32(228732) <> 0)

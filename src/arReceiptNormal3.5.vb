@@ -12,11 +12,11 @@ Partial Public Class arReceiptNormal3
         Dim companyWeb As String
         Dim parts As String()
         Dim invoiceForm As frmInvoiceDetail
-        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkDefaultTitle), 1, 0) = ResourceReader.ReadInt32(233756)
+        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(233756)
         If flag Then
             ' Only document types 0 and 1 set a title. Any other index leaves txtHeaderTitle
             ' unchanged.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
                     TextSetter.Invoke(txtHeaderTitle, StringTable2.GetString(61831))
                 Case 1
@@ -25,7 +25,7 @@ Partial Public Class arReceiptNormal3
         Else
             ' Both types take the same text from txtDocumentTitle, so here the type only
             ' decides whether the title is set at all.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
                     TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                 Case 1
@@ -38,7 +38,7 @@ Partial Public Class arReceiptNormal3
         flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim condition As Boolean
         If flag Then
-            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If condition Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(233760) <> 0)
@@ -84,7 +84,7 @@ Partial Public Class arReceiptNormal3
 
         ' Only payment modes 0 to 3 are handled. For any other mode txtPaymentInfo keeps its
         ' previous state.
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboPaymentMode)
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._payMethodComboBox)
             Case 0, 2
                 Holder009.Invoke(txtPaymentInfo, ResourceReader.ReadInt32(233812) <> 0)
                 ' VB's And does not short-circuit, so both sides are evaluated every time,
@@ -231,66 +231,66 @@ Partial Public Class arReceiptNormal3
         invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
         ' The printed number and the barcode come from the same txtInvoiceNumber text, so they
         ' always match.
-        ProtectedSelfHolder040.Invoke(txtInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtInvoiceNumber)))
-        ClosingHolder.Invoke(barInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtInvoiceNumber)))
+        ProtectedSelfHolder040.Invoke(txtInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
+        ClosingHolder.Invoke(barInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
         ' When the check fails, the field is set to an empty string instead of keeping its
         ' previous text.
-        condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.txtClientCode), CObj(ResourceReader.ReadInt32(234256)), ResourceReader.ReadInt32(234260) <> 0)
+        condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm._customerIdTextBox), CObj(ResourceReader.ReadInt32(234256)), ResourceReader.ReadInt32(234260) <> 0)
         If condition Then
-            ProtectedSelfHolder040.Invoke(txtClientCode, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtClientCode)))
+            ProtectedSelfHolder040.Invoke(txtClientCode, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerIdTextBox)))
         Else
             ProtectedSelfHolder040.Invoke(txtClientCode, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtClientName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtClientName))))
-        ProtectedSelfHolder040.Invoke(txtClientAddress, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtAddress)))
+        ProtectedSelfHolder040.Invoke(txtClientName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerNameTextBox))))
+        ProtectedSelfHolder040.Invoke(txtClientAddress, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerAddressTextBox)))
 
         ' The tax id label and value are switched together, and the value is filled only in
         ' the first branch.
-        condition = If(SlotHolder106.Execute(SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtClientTaxId)), "", ResourceReader.ReadInt32(234264) <> 0) = ResourceReader.ReadInt32(234268), 1, 0) = ResourceReader.ReadInt32(234272)
+        condition = If(SlotHolder106.Execute(SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerTaxIdTextBox)), "", ResourceReader.ReadInt32(234264) <> 0) = ResourceReader.ReadInt32(234268), 1, 0) = ResourceReader.ReadInt32(234272)
         If condition Then
             Holder009.Invoke(lblClientTaxId, ResourceReader.ReadInt32(234276) <> 0)
             Holder009.Invoke(txtClientTaxId, ResourceReader.ReadInt32(234280) <> 0)
-            ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtClientTaxId))))
+            ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerTaxIdTextBox))))
         Else
             Holder009.Invoke(lblClientTaxId, ResourceReader.ReadInt32(234284) <> 0)
             Holder009.Invoke(txtClientTaxId, ResourceReader.ReadInt32(234288) <> 0)
         End If
-        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtCity)))
+        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Execute("", Holder045.Invoke(invoiceForm._customerAmphurTextBox)))
 
-        condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.txtClientName), CObj(ResourceReader.ReadInt32(234292)), ResourceReader.ReadInt32(234296) <> 0)
-        If condition Then ProtectedSelfHolder040.Invoke(txtClientPhone, Holder045.Invoke(invoiceForm.txtCompanyAddress))
+        condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm._customerNameTextBox), CObj(ResourceReader.ReadInt32(234292)), ResourceReader.ReadInt32(234296) <> 0)
+        If condition Then ProtectedSelfHolder040.Invoke(txtClientPhone, Holder045.Invoke(invoiceForm._addressTextBox))
 
         ' Every branch below starts from the text txtClientPhone already holds, so the
         ' assignment at 217 has to come first. When that check fails, phone and fax are added
         ' to whatever the control held before.
-        condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtPhone), "", ResourceReader.ReadInt32(234300) <> 0) = ResourceReader.ReadInt32(234304), 1, 0) = ResourceReader.ReadInt32(234308) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtFax), "", ResourceReader.ReadInt32(234312) <> 0) = ResourceReader.ReadInt32(234316), 1, 0) = ResourceReader.ReadInt32(234320)
+        condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._customerPhoneTextBox), "", ResourceReader.ReadInt32(234300) <> 0) = ResourceReader.ReadInt32(234304), 1, 0) = ResourceReader.ReadInt32(234308) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234312) <> 0) = ResourceReader.ReadInt32(234316), 1, 0) = ResourceReader.ReadInt32(234320)
         If condition Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(234324))
             parts(ResourceReader.ReadInt32(234328)) = TextConverter.Invoke(txtClientPhone)
             parts(ResourceReader.ReadInt32(234332)) = StringTable2.GetString(327459)
-            parts(ResourceReader.ReadInt32(234336)) = Holder045.Invoke(invoiceForm.txtPhone)
+            parts(ResourceReader.ReadInt32(234336)) = Holder045.Invoke(invoiceForm._customerPhoneTextBox)
             parts(ResourceReader.ReadInt32(234340)) = StringTable2.GetString(327476)
-            parts(ResourceReader.ReadInt32(234344)) = Holder045.Invoke(invoiceForm.txtFax)
+            parts(ResourceReader.ReadInt32(234344)) = Holder045.Invoke(invoiceForm._facsimileTextBox)
             ProtectedSelfHolder040.Invoke(txtClientPhone, SharedHolder031.Execute(parts))
         Else
-            condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtPhone), "", ResourceReader.ReadInt32(234348) <> 0) = ResourceReader.ReadInt32(234352), 1, 0) = ResourceReader.ReadInt32(234356) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtFax), "", ResourceReader.ReadInt32(234360) <> 0) = ResourceReader.ReadInt32(234364)
+            condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._customerPhoneTextBox), "", ResourceReader.ReadInt32(234348) <> 0) = ResourceReader.ReadInt32(234352), 1, 0) = ResourceReader.ReadInt32(234356) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234360) <> 0) = ResourceReader.ReadInt32(234364)
             If condition Then
-                ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm.txtPhone)))
+                ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm._customerPhoneTextBox)))
             Else
-                condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtPhone), "", ResourceReader.ReadInt32(234368) <> 0) = ResourceReader.ReadInt32(234372) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtFax), "", ResourceReader.ReadInt32(234376) <> 0) = ResourceReader.ReadInt32(234380), 1, 0) = ResourceReader.ReadInt32(234384)
+                condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm._customerPhoneTextBox), "", ResourceReader.ReadInt32(234368) <> 0) = ResourceReader.ReadInt32(234372) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234376) <> 0) = ResourceReader.ReadInt32(234380), 1, 0) = ResourceReader.ReadInt32(234384)
                 If condition Then
-                    ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327476), Holder045.Invoke(invoiceForm.txtFax)))
+                    ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327476), Holder045.Invoke(invoiceForm._facsimileTextBox)))
                 Else
-                    condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtPhone), "", ResourceReader.ReadInt32(234388) <> 0) = ResourceReader.ReadInt32(234392) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtFax), "", ResourceReader.ReadInt32(234396) <> 0) = ResourceReader.ReadInt32(234400)
+                    condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm._customerPhoneTextBox), "", ResourceReader.ReadInt32(234388) <> 0) = ResourceReader.ReadInt32(234392) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234396) <> 0) = ResourceReader.ReadInt32(234400)
                     If condition Then ProtectedSelfHolder040.Invoke(txtClientPhone, TextConverter.Invoke(txtClientPhone))
                 End If
             End If
         End If
 
-        ProtectedSelfHolder040.Invoke(txtInvoiceDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpInvoiceDate), CType(ResourceReader.ReadInt32(234404), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtInvoiceDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm._dateInvoicePicker), CType(ResourceReader.ReadInt32(234404), DateFormat))))
         ' The barcode data was set at 195 whether or not it is shown. This check only decides
         ' its display.
-        condition = BoolConverter.Invoke(invoiceForm.chkShowBarcode)
+        condition = BoolConverter.Invoke(invoiceForm._printBarcodeCheckBox)
         If condition Then
             Holder009.Invoke(barInvoiceNumber, ResourceReader.ReadInt32(234408) <> 0)
         Else
@@ -298,7 +298,7 @@ Partial Public Class arReceiptNormal3
         End If
         ' The date text is set at 243 in every case, and the label and value are switched
         ' together.
-        condition = BoolConverter.Invoke(invoiceForm.chkShowDate)
+        condition = BoolConverter.Invoke(invoiceForm._dateInvoiceCheckBox)
         If condition Then
             Holder009.Invoke(txtInvoiceDate, ResourceReader.ReadInt32(234416) <> 0)
             Holder009.Invoke(lblInvoiceDate, ResourceReader.ReadInt32(234420) <> 0)

@@ -31,28 +31,28 @@ Partial Public Class arReceiptTax5x9
 
                     ' CDbl throws on empty or non-numeric entry text, so every amount field on the
                     ' invoice screen must hold a number once the invoice is saved.
-                    Me.txtSubTotal.Text = Format(CDbl(.txtSubTotal.Text), StringTable2.GetString(9062))
-                    Me.txtDiscount.Text = Format(CDbl(.txtDiscountAmount.Text), StringTable2.GetString(9062))
-                    Me.lblDiscount.Text = StringTable2.GetString(295484) & .txtDiscountPercent.Text & StringTable2.GetString(10647)
-                    Me.txtTax.Text = Format(CDbl(.txtTax.Text), StringTable2.GetString(9062))
+                    Me.txtSubTotal.Text = Format(CDbl(._netTotalTextBox.Text), StringTable2.GetString(9062))
+                    Me.txtDiscount.Text = Format(CDbl(._discountTextBox.Text), StringTable2.GetString(9062))
+                    Me.lblDiscount.Text = StringTable2.GetString(295484) & ._discountPercentTextBox.Text & StringTable2.GetString(10647)
+                    Me.txtTax.Text = Format(CDbl(._vatTextBox.Text), StringTable2.GetString(9062))
                     Me.txtTax2.Text = Format(CDbl(.txtSecondTax.Text), StringTable2.GetString(9062))
                     If CInt(.InvoiceType) = ResourceReader.ReadInt32(236968) Then
                         ' This reads back the discount and taxes already formatted on this report,
                         ' so those lines must run first and the format must give text CDbl can
                         ' parse. With subtotal 100, discount 10, tax 5 and second tax 3, this
                         ' branch gives 82 and the other gives 85.
-                        Me.txtNetTotal.Text = Format(CDbl(.txtSubTotal.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtTax.Text) - CDbl(Me.txtTax2.Text), StringTable2.GetString(9062))
+                        Me.txtNetTotal.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtTax.Text) - CDbl(Me.txtTax2.Text), StringTable2.GetString(9062))
                     Else
-                        Me.txtNetTotal.Text = Format(CDbl(.txtSubTotal.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtTax.Text), StringTable2.GetString(9062))
+                        Me.txtNetTotal.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtTax.Text), StringTable2.GetString(9062))
                     End If
-                    Me.txtTotal.Text = Format(CDbl(.txtTotal.Text), StringTable2.GetString(9062))
+                    Me.txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
                     ' The amount in words comes from the total re-parsed from its formatted text,
                     ' so it follows the printed figure rather than the raw entry.
                     Me.txtTotalInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(Me.txtTotal.Text)))
                     If CBool(.IncludeReference) Then
                         ' Every occurrence of that string is removed before trimming, not just a
                         ' leading one.
-                        Me.txtReference.Text = "" & Trim(Replace(.txtReference.Text, StringTable2.GetString(232), ""))
+                        Me.txtReference.Text = "" & Trim(Replace(._referenceDocTextBox.Text, StringTable2.GetString(232), ""))
                     Else
                         Me.txtReference.Text = ""
                     End If
@@ -97,15 +97,15 @@ Partial Public Class arReceiptTax5x9
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237068) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237072) <> 0
                     End Select
-                    Me.txtRemarks.Text = .txtRemarks.Text
+                    Me.txtRemarks.Text = ._remarkTextBox.Text
                 Else
-                    Me.txtSubTotal.Text = .txtDefaultAmount.Text
-                    Me.txtDiscount.Text = .txtDefaultAmount.Text
-                    Me.lblDiscount.Text = StringTable2.GetString(295484) & .txtDiscountPercent.Text & StringTable2.GetString(10647)
-                    Me.txtTax.Text = .txtDefaultAmount.Text
-                    Me.txtTax2.Text = .txtDefaultAmount.Text
-                    Me.txtNetTotal.Text = .txtDefaultAmount.Text
-                    Me.txtTotal.Text = .txtDefaultAmount.Text
+                    Me.txtSubTotal.Text = .txtEmptyValue.Text
+                    Me.txtDiscount.Text = .txtEmptyValue.Text
+                    Me.lblDiscount.Text = StringTable2.GetString(295484) & ._discountPercentTextBox.Text & StringTable2.GetString(10647)
+                    Me.txtTax.Text = .txtEmptyValue.Text
+                    Me.txtTax2.Text = .txtEmptyValue.Text
+                    Me.txtNetTotal.Text = .txtEmptyValue.Text
+                    Me.txtTotal.Text = .txtEmptyValue.Text
                     Me.txtTotalInWords.Text = ""
                 End If
             End With
@@ -143,9 +143,9 @@ Partial Public Class arReceiptTax5x9
         ' Only the label prefix depends on the invoice type; the customer name is always taken
         ' from the entry screen.
         If CInt(ReportContext.ActiveDocument.InvoiceDetail.InvoiceType) = ResourceReader.ReadInt32(237096) Then
-            Me.lblCustomer.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
+            Me.lblCustomer.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox.Text & StringTable2.GetString(10647)
         Else
-            Me.lblCustomer.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
+            Me.lblCustomer.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox.Text & StringTable2.GetString(10647)
         End If
 
         With ReportContext.ActiveDocument.InvoiceDetail

@@ -17,12 +17,12 @@ Partial Public Class arReceiptTax5x9
         Dim frm As frmInvoiceDetail
         ' blnFlag picks one of the two heading tables below. In both tables the font family is
         ' the same string (295511); only the size and style change from case to case.
-        Dim blnFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkAlternateTitle), 1, 0) = ConstantTable.ReadInt32(237144)
+        Dim blnFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ConstantTable.ReadInt32(237144)
 
         If blnFlag Then
             ' The title type minus a base from ConstantTable gives the case index. Any result
             ' outside 0 to 8 matches no Case, so lblTitle keeps its designer text and font.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbTitleType) - ConstantTable.ReadInt32(237148)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ConstantTable.ReadInt32(237148)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     ' The size comes from ReadSingle, and the style is an Int32 cast to
@@ -58,7 +58,7 @@ Partial Public Class arReceiptTax5x9
             ' This table subtracts its own base (237224), not the one used above. Cases 0, 1,
             ' 2 and 5 show the same fixed strings as the first table. Cases 3, 4, 6, 7 and 8
             ' take the heading from the invoice screen's txtTitle instead.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbTitleType) - ConstantTable.ReadInt32(237224)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ConstantTable.ReadInt32(237224)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237228), CType(ConstantTable.ReadInt32(237232), FontStyle)))
@@ -96,7 +96,7 @@ Partial Public Class arReceiptTax5x9
         ' blnFlag is reused here. Its heading value is no longer read after the Select blocks.
         Dim blnCheck As Boolean
         If blnFlag Then
-            blnCheck = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            blnCheck = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If blnCheck Then
                 ' The path passed to SelfHolder013 is the same expression that SlotHolder115
                 ' tested just above. Keep the two in step if the logo location changes.
@@ -272,14 +272,14 @@ Partial Public Class arReceiptTax5x9
         frm = ReportContext.ActiveDocument.InvoiceDetail
         ' From here on everything is read from the invoice screen at print time. Nothing is
         ' taken from stored invoice data.
-        ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Apply(Holder045.Invoke(frm.txtReceiptNo)))
-        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(frm.txtAmount))))
+        ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Apply(Holder045.Invoke(frm._invoiceIdTextBox)))
+        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(frm._grandTotalTextBox))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(frm.txtAmountInWords))))
-        ProtectedSelfHolder040.Invoke(txtPaymentMode, DayHolder.Apply("", Holder045.Invoke(frm.cmbPaymentMode)))
+        ProtectedSelfHolder040.Invoke(txtPaymentMode, DayHolder.Apply("", Holder045.Invoke(frm._payMethodComboBox)))
         ' The cheque number and bank name are held in locals so a prefix can be added before
         ' they are combined into the payment details.
-        strChequeNo = SelfHolder042.Apply(Holder045.Invoke(frm.txtChequeNo))
-        strBankName = SelfHolder042.Apply(Holder045.Invoke(frm.txtBankName))
+        strChequeNo = SelfHolder042.Apply(Holder045.Invoke(frm._bankRefTextBox))
+        strBankName = SelfHolder042.Apply(Holder045.Invoke(frm._bankComboBox))
         ' chkCheque picks the prefix pair: 327491/295780 when checked, 327508/327523 when not.
         ' The tests look at the unprefixed text, so a prefix is added only when the raw value
         ' passes.
@@ -298,27 +298,27 @@ Partial Public Class arReceiptTax5x9
         ' Payment details are written only when the SlotHolder078 test on the amount passes.
         ' Otherwise txtPaymentDetails keeps whatever it held before. The text uses the
         ' prefixed cheque number and bank name, so the block above must run first.
-        blnCheck = SlotHolder078.Apply(PloverHolder.Invoke(frm.txtAmount), CObj(ConstantTable.ReadInt32(237776)), ConstantTable.ReadInt32(237780) <> 0)
-        If blnCheck Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Apply(Holder045.Invoke(frm.txtDetails), strChequeNo, strBankName))
+        blnCheck = SlotHolder078.Apply(PloverHolder.Invoke(frm._grandTotalTextBox), CObj(ConstantTable.ReadInt32(237776)), ConstantTable.ReadInt32(237780) <> 0)
+        If blnCheck Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Apply(Holder045.Invoke(frm._remarkTextBox), strChequeNo, strBankName))
         ' The receipt date goes through GuaranteeHolder, SelfHolder042 and InstanceHolder070
         ' before it is formatted. The cheque date below is formatted directly from the picker.
         ' Each uses its own DateFormat entry.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(frm.dtpReceiptDate)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(frm.dtpChequeDate), CType(ConstantTable.ReadInt32(237788), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(frm._dateInvoicePicker)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(frm._datePaidPicker), CType(ConstantTable.ReadInt32(237788), DateFormat))))
 
         ' When this test fails, txtRemarks is not assigned in this method.
-        blnCheck = If(SlotHolder106.Apply(Holder045.Invoke(frm.txtRemarks), "", ConstantTable.ReadInt32(237792) <> 0) = ConstantTable.ReadInt32(237796), 1, 0) = ConstantTable.ReadInt32(237800)
+        blnCheck = If(SlotHolder106.Apply(Holder045.Invoke(frm._remarkTextBox), "", ConstantTable.ReadInt32(237792) <> 0) = ConstantTable.ReadInt32(237796), 1, 0) = ConstantTable.ReadInt32(237800)
         If blnCheck Then
             ' This call sets lblRemarks on the invoice form, not a control on the report.
-            ProtectedSelfHolder136.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237804) <> 0)
-            ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(frm.txtRemarks)))
+            ProtectedSelfHolder136.Invoke(frm.NotesLabel, ConstantTable.ReadInt32(237804) <> 0)
+            ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(frm._remarkTextBox)))
         Else
-            ProtectedSelfHolder136.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237808) <> 0)
+            ProtectedSelfHolder136.Invoke(frm.NotesLabel, ConstantTable.ReadInt32(237808) <> 0)
         End If
 
         ' The value and its label each read their own constant. Keep the pair in step when
         ' changing them, so a label is never shown without its value or the other way round.
-        blnCheck = BoolConverter.Invoke(frm.chkShowDate)
+        blnCheck = BoolConverter.Invoke(frm._dateInvoiceCheckBox)
         If blnCheck Then
             Holder009.Invoke(txtReceiptDate, ConstantTable.ReadInt32(237812) <> 0)
             Holder009.Invoke(lblReceiptDate, ConstantTable.ReadInt32(237816) <> 0)

@@ -28,35 +28,35 @@ Partial Class arReceiptTaxA5
             End With
         Else
             With frmInvoiceDetail
-                If .chkApplyTax.Checked Then
+                If ._vatIncludeCheckBox.Checked Then
                     ' CDbl throws on empty or non-numeric text, so each form amount field must
                     ' hold a number before the receipt is built.
-                    txtTotalHT.Text = Format(CDbl(.txtTotalHT.Text), StringTable2.GetString(9062))
-                    txtDiscount.Text = Format(CDbl(.txtDiscountAmount.Text), StringTable2.GetString(9062))
-                    lblTaxRate.Text = StringTable2.GetString(295484) & .txtTaxRate.Text & StringTable2.GetString(10647)
-                    txtDeposit.Text = Format(CDbl(.txtDeposit.Text), StringTable2.GetString(9062))
+                    txtTotalHT.Text = Format(CDbl(._netTotalTextBox.Text), StringTable2.GetString(9062))
+                    txtDiscount.Text = Format(CDbl(._discountTextBox.Text), StringTable2.GetString(9062))
+                    lblTaxRate.Text = StringTable2.GetString(295484) & ._vatRateTextBox.Text & StringTable2.GetString(10647)
+                    txtDeposit.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
                     txtRetention.Text = Format(CDbl(.txtRetentionAmount.Text), StringTable2.GetString(9062))
                     ' Retention is subtracted only when the tax mode index equals the value read
                     ' here. Otherwise it is printed but left out of the net.
-                    If .cboTaxMode.SelectedIndex = ResourceReader.ReadInt32(280740) Then
-                        txtNetAmount.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text) - CDbl(txtRetention.Text), StringTable2.GetString(9062))
+                    If ._taxTypeComboBox.SelectedIndex = ResourceReader.ReadInt32(280740) Then
+                        txtNetAmount.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text) - CDbl(txtRetention.Text), StringTable2.GetString(9062))
                     Else
-                        txtNetAmount.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text), StringTable2.GetString(9062))
+                        txtNetAmount.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text), StringTable2.GetString(9062))
                     End If
-                    txtTotalTTC.Text = Format(CDbl(.txtTotalTTC.Text), StringTable2.GetString(9062))
+                    txtTotalTTC.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
                     txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtTotalTTC.Text)))
                     txtFooterNote.Text = ""
-                    If .chkShowRemarks.Checked Then
+                    If ._printRemarkCheckBox.Checked Then
                         ' Prefixing "" turns Nothing into an empty string. Every occurrence of the
                         ' looked-up string is removed, then the result is trimmed.
-                        txtRemarks.Text = "" & Replace(.txtRemarks.Text, StringTable2.GetString(232), "").Trim()
+                        txtRemarks.Text = "" & Replace(._remarkTextBox.Text, StringTable2.GetString(232), "").Trim()
                     Else
                         txtRemarks.Text = ""
                     End If
 
                     ' Only indexes 0 to 4 are handled; any other index leaves the payment labels
                     ' unchanged. Indexes 2 to 4 also copy the bank and cheque number.
-                    Select Case .cboPaymentMode.SelectedIndex
+                    Select Case ._payMethodComboBox.SelectedIndex
                         Case 0
                             lblPaymentCash.Visible = ResourceReader.ReadInt32(280744) <> 0
                             lblPaymentCheque.Visible = ResourceReader.ReadInt32(280748) <> 0
@@ -96,17 +96,17 @@ Partial Class arReceiptTaxA5
                             lblChequeNo.Visible = ResourceReader.ReadInt32(280844) <> 0
                     End Select
 
-                    txtObservation.Text = .txtObservation.Text
+                    txtObservation.Text = ._remarkTextBox.Text
                 Else
                     ' Without tax, every amount field shows the same single form amount, and no
                     ' words are printed.
-                    txtTotalHT.Text = .txtAmount.Text
-                    txtDiscount.Text = .txtAmount.Text
-                    lblTaxRate.Text = StringTable2.GetString(295484) & .txtTaxRate.Text & StringTable2.GetString(10647)
-                    txtDeposit.Text = .txtAmount.Text
-                    txtRetention.Text = .txtAmount.Text
-                    txtNetAmount.Text = .txtAmount.Text
-                    txtTotalTTC.Text = .txtAmount.Text
+                    txtTotalHT.Text = ._grandTotalTextBox.Text
+                    txtDiscount.Text = ._grandTotalTextBox.Text
+                    lblTaxRate.Text = StringTable2.GetString(295484) & ._vatRateTextBox.Text & StringTable2.GetString(10647)
+                    txtDeposit.Text = ._grandTotalTextBox.Text
+                    txtRetention.Text = ._grandTotalTextBox.Text
+                    txtNetAmount.Text = ._grandTotalTextBox.Text
+                    txtTotalTTC.Text = ._grandTotalTextBox.Text
                     txtAmountInWords.Text = ""
                 End If
 
@@ -138,22 +138,22 @@ Partial Class arReceiptTaxA5
                 ' The first date field needs both the product setting and the checkbox. An
                 ' unchecked box leaves its previous text.
                 If RecordStore.Product.ShowDate Then
-                    If frmInvoiceDetail.chkPrintDate.Checked Then
-                        txtReceiptDate.Text = Format(frmInvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                    If frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
+                        txtReceiptDate.Text = Format(frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                         txtReceiptDate.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(280872))
                     End If
                 End If
 
                 ' The second date field depends only on the checkbox.
-                If frmInvoiceDetail.chkPrintDate.Checked Then
-                    txtReceiptDate2.Text = Format(frmInvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                If frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
+                    txtReceiptDate2.Text = Format(frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                     txtReceiptDate2.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(280876))
                 End If
             End With
 
             ' The title prefix is chosen by its own configured tax-mode value, separate from the
             ' one used for the net amount.
-            Select Case frmInvoiceDetail.cboTaxMode.SelectedIndex
+            Select Case frmInvoiceDetail._taxTypeComboBox.SelectedIndex
                 Case ResourceReader.ReadInt32(280880)
                     lblReceiptTitle.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
                 Case Else
@@ -163,7 +163,7 @@ Partial Class arReceiptTaxA5
             txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)
 
             With frmInvoiceDetail
-                Select Case .cboLayout.SelectedIndex
+                Select Case ._printFormatComboBox.SelectedIndex
                     ' The range covers three consecutive layout indexes starting at the value
                     ' read. ActiveReports positions are in inches, so each centimetre value passes
                     ' through CmToInch.

@@ -91,8 +91,8 @@ Public Class frmSetMargin
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
         ' The preview is rebuilt only when the invoice grid has more than one row and the selected
         ' receipt form is the 5-layer one (index 0).
-        If ARZ.GridViewDetail.RowCount > 1 Then
-            Select Case ARZ.cboReceiptForm.SelectedIndex
+        If ARZ.LineItemsGrid.RowCount > 1 Then
+            Select Case ARZ._printFormatComboBox.SelectedIndex
                 Case 0
                     Dim oARZ As arReceiptForm5Layer = New arReceiptForm5Layer
                     oARZ.Run()
@@ -122,8 +122,8 @@ Public Class frmSetMargin
         ' This value is saved on every entry, whatever the invoice grid holds.
         SettingsStore.Write("Margin", "Top5Layer2", CStr(AppFlags.Top5Layer2))
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
-        If ARZ.GridViewDetail.RowCount > 1 Then
-            Select Case ARZ.cboReceiptForm.SelectedIndex
+        If ARZ.LineItemsGrid.RowCount > 1 Then
+            Select Case ARZ._printFormatComboBox.SelectedIndex
                 Case 0
                     Dim oARZ As arReceiptForm5Layer = New arReceiptForm5Layer
                     oARZ.Run()
@@ -151,8 +151,8 @@ Public Class frmSetMargin
             Top6Layer1Input.Value = 0
         End If
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
-        If ARZ.GridViewDetail.RowCount > 1 Then
-            Select Case ARZ.cboReceiptForm.SelectedIndex
+        If ARZ.LineItemsGrid.RowCount > 1 Then
+            Select Case ARZ._printFormatComboBox.SelectedIndex
                 ' Index 1 is the 6-layer receipt form.
                 Case 1
                     Dim oARZ As arReceiptForm6Layer = New arReceiptForm6Layer
@@ -183,8 +183,8 @@ Public Class frmSetMargin
         End If
         SettingsStore.Write("Margin", "Top6Layer2", CStr(AppFlags.Top6Layer2))
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
-        If ARZ.GridViewDetail.RowCount > 1 Then
-            Select Case ARZ.cboReceiptForm.SelectedIndex
+        If ARZ.LineItemsGrid.RowCount > 1 Then
+            Select Case ARZ._printFormatComboBox.SelectedIndex
                 Case 1
                     Dim oARZ As arReceiptForm6Layer = New arReceiptForm6Layer
                     oARZ.Run()
