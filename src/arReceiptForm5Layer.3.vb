@@ -47,7 +47,7 @@ Partial Public Class arReceiptForm5Layer
     Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _recordIndex = _recordIndex + Support.ConstantTable.ReadInt32(221264)
         ' The comparison is strict, so a record whose count equals the limit still prints.
-        If _recordIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.PrintOptionsForm.RecordLimitBox) Then
+        If _recordIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.RecordLimitBox) Then
             ' EOF is true whenever the stored value is nonzero.
             eArgs.EOF = Support.ConstantTable.ReadInt32(221268) <> 0
         Else
@@ -83,7 +83,7 @@ Partial Public Class arReceiptForm5Layer
             .Margins.Bottom = CmToInch(Support.ConstantTable.ReadSingle(221312))
             .Orientation = CType(Support.ConstantTable.ReadInt32(221316), PageOrientation)
 
-            Dim paperIndex As Integer = Support.ReceiptHolder.GetIndex(Support.ReportContext.ActiveDocument.PrintOptionsForm.PaperSizeBox)
+            Dim paperIndex As Integer = Support.ReceiptHolder.GetIndex(Support.ReportContext.ActiveDocument.Settings.PaperSizeBox)
             ' Paper kind and size change only for one paper index. For any other selection, the
             ' report keeps its existing paper settings.
             If paperIndex = Support.ConstantTable.ReadInt32(221320) Then

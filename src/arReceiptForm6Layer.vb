@@ -50,7 +50,7 @@ Partial Public Class arReceiptForm6Layer
         ' The limit is re-read from the main form's active row on every fetch, so the cut-off
         ' follows whichever row is active at that moment. The test is strictly greater-than, so a
         ' fetch whose count equals the limit still takes the second branch.
-        If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.MainForm.ActiveRow) Then
+        If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.InvoiceDetail.LineItemsGrid) Then
             InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222788)))
         Else
             InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222792)))
@@ -81,7 +81,7 @@ Partial Public Class arReceiptForm6Layer
         Support.ContextMenu.Invoke(settings, CType(ResourceReader.ReadInt32(222836), PageOrientation))
         ' Only one bin value triggers the paper change. Every other bin keeps the margins and
         ' orientation set above.
-        Dim printerBin As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.MainForm.PrinterBin)
+        Dim printerBin As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.Settings.PrinterBin)
         If printerBin = ResourceReader.ReadInt32(222840) Then
             ' The two size values are written after the paper kind for this bin, so they are the
             ' last ones applied.

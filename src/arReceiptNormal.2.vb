@@ -90,12 +90,12 @@ Partial Public Class arReceiptNormal
                 ' _alternationFlag, together with a test on each box, decides between
                 ' txtCustomerInfo1 and txtCustomerInfo2. When neither condition holds,
                 ' txtCustomerInfo keeps its earlier text.
-                condition = _alternationFlag = ResourceReader.ReadInt32(225516) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerInfo1)), "", ResourceReader.ReadInt32(225520) <> 0) = ResourceReader.ReadInt32(225524), 1, 0) = ResourceReader.ReadInt32(225528)
+                condition = _alternationFlag = ResourceReader.ReadInt32(225516) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(225520) <> 0) = ResourceReader.ReadInt32(225524), 1, 0) = ResourceReader.ReadInt32(225528)
                 If condition Then
-                    TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerInfo1))
+                    TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
                 Else
-                    condition = If(_alternationFlag = ResourceReader.ReadInt32(225532), 1, 0) = ResourceReader.ReadInt32(225536) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerInfo2)), "", ResourceReader.ReadInt32(225540) <> 0) = ResourceReader.ReadInt32(225544), 1, 0) = ResourceReader.ReadInt32(225548)
-                    If condition Then TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerInfo2))
+                    condition = If(_alternationFlag = ResourceReader.ReadInt32(225532), 1, 0) = ResourceReader.ReadInt32(225536) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(225540) <> 0) = ResourceReader.ReadInt32(225544), 1, 0) = ResourceReader.ReadInt32(225548)
+                    If condition Then TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
                 End If
             Case 1, 3
                 Holder009.Invoke(txtCustomerInfo, ResourceReader.ReadInt32(225552) <> 0)

@@ -266,8 +266,20 @@ Partial Public Class arReceiptNormal
         '
         Me.PageFooterSection.Height = 0.25!
         Me.PageFooterSection.Name = "PageFooterSection"
+        Me.txtCustomerInfo = New DataDynamics.ActiveReports.TextBox()
+        '
+        'PageHeaderSection: the controls that the code fills
+        '
+        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtCustomerInfo})
+        Me.PageHeaderSection.Height = 2.00!
+        Me.txtCustomerInfo.Name = "txtCustomerInfo"
+        Me.txtCustomerInfo.Left = 0.00!
+        Me.txtCustomerInfo.Top = 1.75!
+        Me.txtCustomerInfo.Width = 2.40!
+        Me.txtCustomerInfo.Height = 0.20!
         Me.Sections.Add(Me.PageHeaderSection)
         Me.Sections.Add(Me.DetailSection)
         Me.Sections.Add(Me.PageFooterSection)
     End Sub
+    Friend WithEvents txtCustomerInfo As DataDynamics.ActiveReports.TextBox
 End Class

@@ -15,7 +15,7 @@ Partial Public Class arReceiptNormal1
         Dim parts() As String
         Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(228068))
         If condition Then
-            ' Only cases 0 and 1 set a title. Any other cboTitleType value leaves txtTitle
+            ' Only cases 0 and 1 set a title. Any other cboReceiptType value leaves txtTitle
             ' unchanged.
             Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
                 Case 0
@@ -24,7 +24,7 @@ Partial Public Class arReceiptNormal1
                     TextSetter.Apply(txtTitle, StringTable2.GetString(327282))
             End Select
         Else
-            ' Both cases assign the same custom title, so cboTitleType only decides whether a
+            ' Both cases assign the same custom title, so cboReceiptType only decides whether a
             ' title is set at all. Values other than 0 or 1 set none.
             Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
                 Case 0

@@ -81,6 +81,14 @@ Partial Public Class arReceiptNormal1
     Friend WithEvents Label1 As DataDynamics.ActiveReports.Label
 
     Private _fetchCount As Integer
+    ''' <summary>
+    ''' The page design in centimetres: an A4 sheet, half a centimetre of margin, and one print of
+    ''' the grid per receipt.
+    ''' </summary>
+    Private Const A4DesignWidth As Single = 21.0F
+    Private Const A4ReportLength As Single = 29.7F
+    Private Const DesignMargin As Single = 0.5F
+    Private Const GridNoOfPrints As Integer = 1
     Private _pageScale As Double
     Private _lineCount As Integer
     ''' <summary>

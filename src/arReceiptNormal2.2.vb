@@ -32,7 +32,7 @@ Partial Public Class arReceiptNormal2
         _currentPage = _currentPage + 1
         ' With a limit of 5, fetches 1 to 5 yield rows and the sixth ends the data; a limit of 0
         ' or less yields no rows.
-        If _currentPage > CInt(gARSetup.rsDetailLines) Then
+        If _currentPage > CInt(Support.ReportContext.ActiveDocument.Settings.rsDetailLines) Then
             e.EOF = True
         Else
             e.EOF = False
@@ -59,7 +59,7 @@ Partial Public Class arReceiptNormal2
         ps.Orientation = DataDynamics.ActiveReports.Document.PageOrientation.Default
         ' Any value outside 0 to 3 leaves the paper kind unchanged and the orientation at its
         ' default.
-        Select Case CInt(GlobalVariablesModule.gARSetup.rsTypePaper)
+        Select Case CInt(Support.ReportContext.ActiveDocument.Settings.rsTypePaper)
             Case 0
                 ps.PaperKind = System.Drawing.Printing.PaperKind.A5
             Case 1
@@ -97,6 +97,6 @@ Partial Public Class arReceiptNormal2
         Me.TxtDetail18.Text = ""
         Me.TxtDetail19.Text = ""
         ' Trim drops leading and trailing spaces from the configured caption.
-        Me.LblHeaderInvoice.Text = Trim(CStr(GlobalVariablesModule.gARSetup.rsHeaderInvoice))
+        Me.LblHeaderInvoice.Text = Trim(CStr(Support.ReportContext.ActiveDocument.Settings.rsHeaderInvoice))
     End Sub
 End Class

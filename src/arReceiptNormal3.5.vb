@@ -90,12 +90,12 @@ Partial Public Class arReceiptNormal3
                 ' VB's And does not short-circuit, so both sides are evaluated every time,
                 ' including the SlotHolder106 call on the label text. The note at 80 is tried
                 ' only when this check fails, so the label wins when both could apply.
-                condition = _instanceCount = ResourceReader.ReadInt32(233816) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentLabel)), "", ResourceReader.ReadInt32(233820) <> 0) = ResourceReader.ReadInt32(233824), 1, 0) = ResourceReader.ReadInt32(233828)
+                condition = _instanceCount = ResourceReader.ReadInt32(233816) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(233820) <> 0) = ResourceReader.ReadInt32(233824), 1, 0) = ResourceReader.ReadInt32(233828)
                 If condition Then
-                    TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentLabel))
+                    TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
                 Else
-                    condition = If(_instanceCount = ResourceReader.ReadInt32(233832), 1, 0) = ResourceReader.ReadInt32(233836) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentNote)), "", ResourceReader.ReadInt32(233840) <> 0) = ResourceReader.ReadInt32(233844), 1, 0) = ResourceReader.ReadInt32(233848)
-                    If condition Then TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentNote))
+                    condition = If(_instanceCount = ResourceReader.ReadInt32(233832), 1, 0) = ResourceReader.ReadInt32(233836) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(233840) <> 0) = ResourceReader.ReadInt32(233844), 1, 0) = ResourceReader.ReadInt32(233848)
+                    If condition Then TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
                 End If
             Case 1, 3
                 Holder009.Invoke(txtPaymentInfo, ResourceReader.ReadInt32(233852) <> 0)

@@ -1,5 +1,6 @@
 Imports DataDynamics.ActiveReports
 Imports DataDynamics.ActiveReports.Document
+Imports Support
 
 Partial Public Class arReceiptTax5x9
     Inherits DataDynamics.ActiveReports.ActiveReport
@@ -42,7 +43,7 @@ Partial Public Class arReceiptTax5x9
         _fetchCount += 15
         ' The test is strictly greater than, so a count equal to intReceiptCounter still reads a
         ' row.
-        If (_fetchCount > User.objRpt.intReceiptCounter) Then
+        If (_fetchCount > ReportContext.ActiveDocument.Settings.intReceiptCounter) Then
             eArgs.EOF = 1
         Else
             eArgs.EOF = 0
@@ -52,7 +53,7 @@ Partial Public Class arReceiptTax5x9
     Private Sub ToggleAlternateRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DetailBand.Format
         ' Cycles through 1 to ReceiptTax. With ReceiptTax at 3 and a start of 0, the values run 1,
         ' 2, 3, 1. At zero or below, it stays at 1.
-        If (_instanceCounter < User.Print.ReceiptTax) Then
+        If (_instanceCounter < ReportContext.ActiveDocument.Settings.ReceiptTax) Then
             _instanceCounter = _instanceCounter + 1
         Else
             _instanceCounter = 1
@@ -62,26 +63,26 @@ Partial Public Class arReceiptTax5x9
 
     Private Sub PageSetup()
         Dim g As PageSettings = Me.PageSettings
-        g.Margins.Top = CSng(User.Print.ReceiptTaxMarginTop)
-        g.Margins.Left = CSng(User.Print.ReceiptTaxMarginLeft)
-        g.Margins.Right = CSng(User.Print.ReceiptTaxMarginRight)
-        g.Margins.Bottom = CSng(User.Print.ReceiptTaxMarginBottom)
+        g.Margins.Top = CSng(AppFlags.PrintMarginTop)
+        g.Margins.Left = CSng(AppFlags.PrintMarginLeft)
+        g.Margins.Right = CSng(AppFlags.PrintMarginRight)
+        g.Margins.Bottom = CSng(AppFlags.PrintMarginBottom)
         ' Paper height depends on the receipt printer. Width is 5.83 for every printer.
-        Select Case User.objRpt.Setting.c_systemPrinterReceipt
+        Select Case AppFlags.PrinterMode
             Case SystemReceiptPrinter.EpsonPLQ20
                 g.PaperHeight = 8.6
             Case Else
                 g.PaperHeight = 8.27
         End Select
         Me.PageSettings.PaperWidth = 5.83
-        Select Case User.objRpt.Setting.c_systemPrinterReceipt
+        Select Case AppFlags.PrinterMode
             ' Only this printer gets orientation, a custom paper kind, a paper source and a copy
             ' count. Other printers keep the report's own values.
             Case SystemReceiptPrinter.PaperTaxFull
                 g.Orientation = PageOrientation.Portrait
                 Me.PageSettings.PaperKind = Printing.PaperKind.Custom
-                Me.Printer.PaperSource = User.Print.ReceiptTaxPaperSource
-                Me.Printer.Copies = User.Print.ReceiptTaxCopies
+                Me.Printer.PaperSource = ReportContext.ActiveDocument.Settings.ReceiptTaxPaperSource
+                Me.Printer.Copies = ReportContext.ActiveDocument.Settings.ReceiptTaxCopies
 
             Case Else
 
@@ -94,5 +95,40 @@ Partial Public Class arReceiptTax5x9
         Call clearEnglish()
         Call clearThai()
         Call clearExcel()
+    End Sub
+
+    ''' <summary>
+    ''' The company and receipt heading fields.
+    ''' </summary>
+    Private Sub clearEnglish()
+        txtCompanyName.Text = ""
+        txtCompanyInfo.Text = ""
+        txtTaxNo.Text = ""
+        txtReceiptNo.Text = ""
+        txtReceiptDate.Text = ""
+        txtReference.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' The amounts spelled out in words.
+    ''' </summary>
+    Private Sub clearThai()
+        txtAmountInWords.Text = ""
+        txtTotalInWords.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' The figures and the payment fields.
+    ''' </summary>
+    Private Sub clearExcel()
+        txtSubTotal.Text = ""
+        txtDiscount.Text = ""
+        txtTax.Text = ""
+        txtTax2.Text = ""
+        txtNetTotal.Text = ""
+        txtTotal.Text = ""
+        txtPaid.Text = ""
+        txtPaymentMode.Text = ""
+        txtPaymentDetails.Text = ""
     End Sub
 End Class

@@ -72,8 +72,8 @@ Partial Class arReceiptTaxA5
                             lblPaymentCheque.Visible = ResourceReader.ReadInt32(280780) <> 0
                             lblPaymentTransfer.Visible = ResourceReader.ReadInt32(280784) <> 0
                             lblPaymentOther.Visible = ResourceReader.ReadInt32(280788) <> 0
-                            txtBank.Text = .cboBank.Text
-                            txtChequeNo.Text = .txtChequeNo.Text
+                            txtBank.Text = ._bankComboBox.Text
+                            txtChequeNo.Text = ._bankRefTextBox.Text
                             lblBank.Visible = ResourceReader.ReadInt32(280792) <> 0
                             lblChequeNo.Visible = ResourceReader.ReadInt32(280796) <> 0
                         Case 3
@@ -81,8 +81,8 @@ Partial Class arReceiptTaxA5
                             lblPaymentCheque.Visible = ResourceReader.ReadInt32(280804) <> 0
                             lblPaymentTransfer.Visible = ResourceReader.ReadInt32(280808) <> 0
                             lblPaymentOther.Visible = ResourceReader.ReadInt32(280812) <> 0
-                            txtBank.Text = .cboBank.Text
-                            txtChequeNo.Text = .txtChequeNo.Text
+                            txtBank.Text = ._bankComboBox.Text
+                            txtChequeNo.Text = ._bankRefTextBox.Text
                             lblBank.Visible = ResourceReader.ReadInt32(280816) <> 0
                             lblChequeNo.Visible = ResourceReader.ReadInt32(280820) <> 0
                         Case 4
@@ -90,8 +90,8 @@ Partial Class arReceiptTaxA5
                             lblPaymentCheque.Visible = ResourceReader.ReadInt32(280828) <> 0
                             lblPaymentTransfer.Visible = ResourceReader.ReadInt32(280832) <> 0
                             lblPaymentOther.Visible = ResourceReader.ReadInt32(280836) <> 0
-                            txtBank.Text = .cboBank.Text
-                            txtChequeNo.Text = .txtChequeNo.Text
+                            txtBank.Text = ._bankComboBox.Text
+                            txtChequeNo.Text = ._bankRefTextBox.Text
                             lblBank.Visible = ResourceReader.ReadInt32(280840) <> 0
                             lblChequeNo.Visible = ResourceReader.ReadInt32(280844) <> 0
                     End Select
@@ -155,9 +155,9 @@ Partial Class arReceiptTaxA5
             ' one used for the net amount.
             Select Case frmInvoiceDetail._taxTypeComboBox.SelectedIndex
                 Case ResourceReader.ReadInt32(280880)
-                    lblReceiptTitle.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
+                    lblReceiptTitle.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
                 Case Else
-                    lblReceiptTitle.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
+                    lblReceiptTitle.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
             End Select
 
             txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)

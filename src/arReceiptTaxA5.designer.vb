@@ -528,8 +528,174 @@ Partial Public Class arReceiptTaxA5
         '
         Me.PageFooter.Height = 0.25!
         Me.PageFooter.Name = "PageFooter"
+        Me.lblReceiptTitle = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail1 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail2 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail3 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail4 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail5 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail6 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail7 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail8 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail9 = New DataDynamics.ActiveReports.Label()
+        Me.lblDetail10 = New DataDynamics.ActiveReports.Label()
+        Me.lblSignature = New DataDynamics.ActiveReports.Label()
+        Me.lblStampCaption = New DataDynamics.ActiveReports.Label()
+        Me.lblDateCaption = New DataDynamics.ActiveReports.Label()
+        Me.lblCity = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentCash = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentCheque = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentTransfer = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentOther = New DataDynamics.ActiveReports.Label()
+        Me.txtBank = New DataDynamics.ActiveReports.TextBox()
+        Me.txtChequeNo = New DataDynamics.ActiveReports.TextBox()
+        Me.lblBank = New DataDynamics.ActiveReports.Label()
+        Me.lblChequeNo = New DataDynamics.ActiveReports.Label()
+        '
+        'PageHeader: the controls that the code fills
+        '
+        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblReceiptTitle, Me.lblDetail1, Me.lblDetail2, Me.lblDetail3, Me.lblDetail4, Me.lblDetail5, Me.lblDetail6, Me.lblDetail7, Me.lblDetail8, Me.lblDetail9, Me.lblDetail10, Me.lblSignature, Me.lblStampCaption, Me.lblDateCaption, Me.lblCity, Me.lblPaymentCash, Me.lblPaymentCheque, Me.lblPaymentTransfer, Me.lblPaymentOther, Me.txtBank, Me.txtChequeNo, Me.lblBank, Me.lblChequeNo})
+        Me.PageHeader.Height = 6.25!
+        Me.lblReceiptTitle.Name = "lblReceiptTitle"
+        Me.lblReceiptTitle.Left = 0.00!
+        Me.lblReceiptTitle.Top = 4.25!
+        Me.lblReceiptTitle.Width = 2.40!
+        Me.lblReceiptTitle.Height = 0.20!
+        Me.lblDetail1.Name = "lblDetail1"
+        Me.lblDetail1.Left = 2.50!
+        Me.lblDetail1.Top = 4.25!
+        Me.lblDetail1.Width = 2.40!
+        Me.lblDetail1.Height = 0.20!
+        Me.lblDetail2.Name = "lblDetail2"
+        Me.lblDetail2.Left = 5.00!
+        Me.lblDetail2.Top = 4.25!
+        Me.lblDetail2.Width = 2.40!
+        Me.lblDetail2.Height = 0.20!
+        Me.lblDetail3.Name = "lblDetail3"
+        Me.lblDetail3.Left = 0.00!
+        Me.lblDetail3.Top = 4.50!
+        Me.lblDetail3.Width = 2.40!
+        Me.lblDetail3.Height = 0.20!
+        Me.lblDetail4.Name = "lblDetail4"
+        Me.lblDetail4.Left = 2.50!
+        Me.lblDetail4.Top = 4.50!
+        Me.lblDetail4.Width = 2.40!
+        Me.lblDetail4.Height = 0.20!
+        Me.lblDetail5.Name = "lblDetail5"
+        Me.lblDetail5.Left = 5.00!
+        Me.lblDetail5.Top = 4.50!
+        Me.lblDetail5.Width = 2.40!
+        Me.lblDetail5.Height = 0.20!
+        Me.lblDetail6.Name = "lblDetail6"
+        Me.lblDetail6.Left = 0.00!
+        Me.lblDetail6.Top = 4.75!
+        Me.lblDetail6.Width = 2.40!
+        Me.lblDetail6.Height = 0.20!
+        Me.lblDetail7.Name = "lblDetail7"
+        Me.lblDetail7.Left = 2.50!
+        Me.lblDetail7.Top = 4.75!
+        Me.lblDetail7.Width = 2.40!
+        Me.lblDetail7.Height = 0.20!
+        Me.lblDetail8.Name = "lblDetail8"
+        Me.lblDetail8.Left = 5.00!
+        Me.lblDetail8.Top = 4.75!
+        Me.lblDetail8.Width = 2.40!
+        Me.lblDetail8.Height = 0.20!
+        Me.lblDetail9.Name = "lblDetail9"
+        Me.lblDetail9.Left = 0.00!
+        Me.lblDetail9.Top = 5.00!
+        Me.lblDetail9.Width = 2.40!
+        Me.lblDetail9.Height = 0.20!
+        Me.lblDetail10.Name = "lblDetail10"
+        Me.lblDetail10.Left = 2.50!
+        Me.lblDetail10.Top = 5.00!
+        Me.lblDetail10.Width = 2.40!
+        Me.lblDetail10.Height = 0.20!
+        Me.lblSignature.Name = "lblSignature"
+        Me.lblSignature.Left = 5.00!
+        Me.lblSignature.Top = 5.00!
+        Me.lblSignature.Width = 2.40!
+        Me.lblSignature.Height = 0.20!
+        Me.lblStampCaption.Name = "lblStampCaption"
+        Me.lblStampCaption.Left = 0.00!
+        Me.lblStampCaption.Top = 5.25!
+        Me.lblStampCaption.Width = 2.40!
+        Me.lblStampCaption.Height = 0.20!
+        Me.lblDateCaption.Name = "lblDateCaption"
+        Me.lblDateCaption.Left = 2.50!
+        Me.lblDateCaption.Top = 5.25!
+        Me.lblDateCaption.Width = 2.40!
+        Me.lblDateCaption.Height = 0.20!
+        Me.lblCity.Name = "lblCity"
+        Me.lblCity.Left = 5.00!
+        Me.lblCity.Top = 5.25!
+        Me.lblCity.Width = 2.40!
+        Me.lblCity.Height = 0.20!
+        Me.lblPaymentCash.Name = "lblPaymentCash"
+        Me.lblPaymentCash.Left = 0.00!
+        Me.lblPaymentCash.Top = 5.50!
+        Me.lblPaymentCash.Width = 2.40!
+        Me.lblPaymentCash.Height = 0.20!
+        Me.lblPaymentCheque.Name = "lblPaymentCheque"
+        Me.lblPaymentCheque.Left = 2.50!
+        Me.lblPaymentCheque.Top = 5.50!
+        Me.lblPaymentCheque.Width = 2.40!
+        Me.lblPaymentCheque.Height = 0.20!
+        Me.lblPaymentTransfer.Name = "lblPaymentTransfer"
+        Me.lblPaymentTransfer.Left = 5.00!
+        Me.lblPaymentTransfer.Top = 5.50!
+        Me.lblPaymentTransfer.Width = 2.40!
+        Me.lblPaymentTransfer.Height = 0.20!
+        Me.lblPaymentOther.Name = "lblPaymentOther"
+        Me.lblPaymentOther.Left = 0.00!
+        Me.lblPaymentOther.Top = 5.75!
+        Me.lblPaymentOther.Width = 2.40!
+        Me.lblPaymentOther.Height = 0.20!
+        Me.txtBank.Name = "txtBank"
+        Me.txtBank.Left = 2.50!
+        Me.txtBank.Top = 5.75!
+        Me.txtBank.Width = 2.40!
+        Me.txtBank.Height = 0.20!
+        Me.txtChequeNo.Name = "txtChequeNo"
+        Me.txtChequeNo.Left = 5.00!
+        Me.txtChequeNo.Top = 5.75!
+        Me.txtChequeNo.Width = 2.40!
+        Me.txtChequeNo.Height = 0.20!
+        Me.lblBank.Name = "lblBank"
+        Me.lblBank.Left = 0.00!
+        Me.lblBank.Top = 6.00!
+        Me.lblBank.Width = 2.40!
+        Me.lblBank.Height = 0.20!
+        Me.lblChequeNo.Name = "lblChequeNo"
+        Me.lblChequeNo.Left = 2.50!
+        Me.lblChequeNo.Top = 6.00!
+        Me.lblChequeNo.Width = 2.40!
+        Me.lblChequeNo.Height = 0.20!
         Me.Sections.Add(Me.PageHeader)
         Me.Sections.Add(Me.Detail)
         Me.Sections.Add(Me.PageFooter)
     End Sub
+    Friend WithEvents lblReceiptTitle As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail3 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail4 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail5 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail6 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail7 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail8 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail9 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDetail10 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblSignature As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblStampCaption As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDateCaption As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblCity As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentCash As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentCheque As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentTransfer As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentOther As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtBank As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtChequeNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblBank As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblChequeNo As DataDynamics.ActiveReports.Label
 End Class

@@ -97,8 +97,8 @@ Public Class frmSetMargin
                     Dim oARZ As arReceiptForm5Layer = New arReceiptForm5Layer
                     oARZ.Run()
                     ' Zoom goes back to 100% for each rebuilt document.
-                    ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
-                    ARZ.ReceiptViewer.Document = oARZ.Document
+                    ARZ.InvoiceViewer.ReportViewer.Zoom = 1.0F
+                    ARZ.InvoiceViewer.Document = oARZ.Document
             End Select
             ' Here the value is saved only inside the row check. CStr uses the current culture's
             ' decimal separator.
@@ -127,8 +127,8 @@ Public Class frmSetMargin
                 Case 0
                     Dim oARZ As arReceiptForm5Layer = New arReceiptForm5Layer
                     oARZ.Run()
-                    ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
-                    ARZ.ReceiptViewer.Document = oARZ.Document
+                    ARZ.InvoiceViewer.ReportViewer.Zoom = 1.0F
+                    ARZ.InvoiceViewer.Document = oARZ.Document
             End Select
         End If
         ARZ = Nothing
@@ -157,8 +157,8 @@ Public Class frmSetMargin
                 Case 1
                     Dim oARZ As arReceiptForm6Layer = New arReceiptForm6Layer
                     oARZ.Run()
-                    ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
-                    ARZ.ReceiptViewer.Document = oARZ.Document
+                    ARZ.InvoiceViewer.ReportViewer.Zoom = 1.0F
+                    ARZ.InvoiceViewer.Document = oARZ.Document
             End Select
             SettingsStore.Write("Margin", "Top6Layer1", CStr(AppFlags.Top6Layer1))
         End If
@@ -188,8 +188,8 @@ Public Class frmSetMargin
                 Case 1
                     Dim oARZ As arReceiptForm6Layer = New arReceiptForm6Layer
                     oARZ.Run()
-                    ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
-                    ARZ.ReceiptViewer.Document = oARZ.Document
+                    ARZ.InvoiceViewer.ReportViewer.Zoom = 1.0F
+                    ARZ.InvoiceViewer.Document = oARZ.Document
             End Select
         End If
         ARZ = Nothing
