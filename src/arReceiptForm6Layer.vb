@@ -47,8 +47,8 @@ Partial Public Class arReceiptForm6Layer
         ' _pageIndex is a field, so this count keeps growing across every FetchData call on this
         ' report instance.
         _pageIndex = _pageIndex + ResourceReader.ReadInt32(222784)
-        ' The limit is re-read from the main form's active row on every fetch, so the cut-off
-        ' follows whichever row is active at that moment. The test is strictly greater-than, so a
+        ' The limit is re-read from the invoice window's item grid on every fetch, so the cut-off
+        ' follows however many rows it holds at that moment. The test is strictly greater-than, so a
         ' fetch whose count equals the limit still takes the second branch.
         If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.InvoiceDetail.LineItemsGrid) Then
             InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222788)))
