@@ -208,21 +208,21 @@ Partial Public Class arReceiptForm5Layer
         ' Invoice detail fields
         invoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Apply(txtCustomerName, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerNameTextBox)))
-        ProtectedSelfHolder040.Apply(txtCustomerAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerAddressTextBox))))
+        ProtectedSelfHolder040.Apply(txtCustomerAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._addressTextBox))))
         ProtectedSelfHolder040.Apply(txtCustomerCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerAmphurTextBox))))
         ProtectedSelfHolder040.Apply(txtCustomerState, DayHolder.Invoke("", Holder045.Apply(invoiceDetail._customerProvinceTextBox)))
         ' txtCustomerAddress2 is assigned only when this test passes. Otherwise it keeps
         ' whatever text the layout already holds.
-        condition = SlotHolder078.Invoke(PloverHolder.Apply(invoiceDetail._customerAddressTextBox), ResourceReader.ReadInt32(221932), ResourceReader.ReadInt32(221936) <> 0)
+        condition = SlotHolder078.Invoke(PloverHolder.Apply(invoiceDetail._addressTextBox), ResourceReader.ReadInt32(221932), ResourceReader.ReadInt32(221936) <> 0)
         If condition Then
             ProtectedSelfHolder040.Apply(txtCustomerAddress2, Holder045.Apply(invoiceDetail._addressTextBox))
         End If
-        ProtectedSelfHolder040.Apply(txtCustomerPhone, DayHolder.Invoke("", Holder045.Apply(invoiceDetail._customerPhoneTextBox)))
-        condition = If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerPhoneTextBox)), "", ResourceReader.ReadInt32(221940) <> 0) = ResourceReader.ReadInt32(221944), 1, 0) = ResourceReader.ReadInt32(221948)
+        ProtectedSelfHolder040.Apply(txtCustomerPhone, DayHolder.Invoke("", Holder045.Apply(invoiceDetail._telephoneTextBox)))
+        condition = If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._telephoneTextBox)), "", ResourceReader.ReadInt32(221940) <> 0) = ResourceReader.ReadInt32(221944), 1, 0) = ResourceReader.ReadInt32(221948)
         If condition Then
             ' Reads txtCustomerPhone back, so it has to follow the assignment above, or the
             ' mobile number would be appended to stale text.
-            ProtectedSelfHolder040.Apply(txtCustomerPhone, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerPhone), StringTable2.GetString(326948), SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerPhoneTextBox))))
+            ProtectedSelfHolder040.Apply(txtCustomerPhone, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerPhone), StringTable2.GetString(326948), SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._telephoneTextBox))))
         End If
         ProtectedSelfHolder040.Apply(txtInvoiceNo, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._invoiceIdTextBox)))
         ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._referenceDocTextBox)))

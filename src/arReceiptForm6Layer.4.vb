@@ -219,12 +219,12 @@ Partial Public Class arReceiptForm6Layer
 		frmInvoice = ReportContext.ActiveDocument.InvoiceDetail
 		ProtectedSelfHolder040.Apply(txtNumber, SelfHolder042.Invoke(Holder045.Apply(frmInvoice._invoiceIdTextBox)))
 		ProtectedSelfHolder040.Apply(txtParty, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice._customerNameTextBox))))
-		ProtectedSelfHolder040.Apply(txtPartyDetail, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice._customerAddressTextBox))))
+		ProtectedSelfHolder040.Apply(txtPartyDetail, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice._addressTextBox))))
 		ProtectedSelfHolder040.Apply(txtTotal, DayHolder.Invoke("", Holder045.Apply(frmInvoice._grandTotalTextBox)))
 		' txtPartyAddress is written only when the test on txtParty passes. Otherwise this handler
 		' leaves it untouched.
 		blnResult = SlotHolder078.Invoke(PloverHolder.Apply(frmInvoice._customerNameTextBox), ResourceReader.ReadInt32(223452), ResourceReader.ReadInt32(223456) <> 0)
-		If blnResult Then ProtectedSelfHolder040.Apply(txtPartyAddress, Holder045.Apply(frmInvoice._customerAddressTextBox))
+		If blnResult Then ProtectedSelfHolder040.Apply(txtPartyAddress, Holder045.Apply(frmInvoice._addressTextBox))
 		ProtectedSelfHolder040.Apply(txtPaymentMode, DayHolder.Invoke("", Holder045.Apply(frmInvoice._payMethodComboBox)))
 		ProtectedSelfHolder040.Apply(txtBankName, DayHolder.Invoke("", Holder045.Apply(frmInvoice._bankComboBox)))
 		ProtectedSelfHolder040.Apply(txtNarration, SelfHolder042.Invoke(Holder045.Apply(frmInvoice._remarkTextBox)))

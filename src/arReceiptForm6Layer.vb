@@ -50,7 +50,7 @@ Partial Public Class arReceiptForm6Layer
         ' The limit is re-read from the invoice window's item grid on every fetch, so the cut-off
         ' follows however many rows it holds at that moment. The test is strictly greater-than, so a
         ' fetch whose count equals the limit still takes the second branch.
-        If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.InvoiceDetail.LineItemsGrid) Then
+        If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.InvoiceDetail._dataGridView) Then
             InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222788)))
         Else
             InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222792)))

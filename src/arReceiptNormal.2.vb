@@ -20,14 +20,14 @@ Partial Public Class arReceiptNormal
         ' layout text. In the second branch, both types take the same custom title from
         ' txtCustomTitle.
         If flag Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
                     TextSetter.Invoke(txtReceiptTitle, StringTable2.GetString(61831))
                 Case 1
                     TextSetter.Invoke(txtReceiptTitle, StringTable2.GetString(327282))
             End Select
         Else
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
                     TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                 Case 1

@@ -16,30 +16,30 @@ Partial Public Class arReceiptNormal
         txtPage.Text = CStr(_currentPage) & StringTable2.GetString(3425)
         With ReportContext.ActiveDocument.InvoiceDetail
             If .chkCombineDescription.Checked Then
-                txtDescription.Text = Trim(CStr(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225368)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225372)).Value))
+                txtDescription.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225368)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225372)).Value))
             Else
-                txtDescription.Text = Trim(CStr(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225376)).Value))
+                txtDescription.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225376)).Value))
             End If
             ' The note is appended only when its cell is non-blank and chkAppendNote is
             ' checked.
-            If Trim(CStr(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225380)).Value)) <> "" Then
+            If Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225380)).Value)) <> "" Then
                 If .chkAppendNote.Checked Then
-                    txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225396)).Value))
+                    txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225396)).Value))
                 End If
             End If
             ' The cell must hold a value CDbl can convert.
-            txtQuantity.Text = Format(CDbl(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225400)).Value), StringTable2.GetString(9062))
-            txtUnit.Text = Trim(CStr(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225404)).Value))
+            txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225400)).Value), StringTable2.GetString(9062))
+            txtUnit.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225404)).Value))
         End With
         If ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
             With ReportContext.ActiveDocument.InvoiceDetail
-                txtRate.Text = Format(CDbl(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225408)).Value), StringTable2.GetString(9062))
+                txtRate.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225408)).Value), StringTable2.GetString(9062))
                 If ReportContext.ActiveDocument.InvoiceDetail.rbTaxPercent.Checked Then
-                    txtTaxRate.Text = Format(CDbl(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225412)).Value), StringTable2.GetString(9062))
+                    txtTaxRate.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225412)).Value), StringTable2.GetString(9062))
                 Else
-                    txtTaxRate.Text = CStr(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225416)).Value & StringTable2.GetString(10647))
+                    txtTaxRate.Text = CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225416)).Value & StringTable2.GetString(10647))
                 End If
-                txtAmount.Text = Format(CDbl(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225420)).Value), StringTable2.GetString(9062))
+                txtAmount.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225420)).Value), StringTable2.GetString(9062))
             End With
             ' The total adds back the formatted text rather than the raw cell, so it sums the
             ' amounts as printed. Rows are counted only while rates are shown.

@@ -15,18 +15,18 @@ Partial Public Class arReceiptNormal1
         Dim parts() As String
         Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(228068))
         If condition Then
-            ' Only cases 0 and 1 set a title. Any other cboReceiptType value leaves txtTitle
+            ' Only cases 0 and 1 set a title. Any other cmbInvoiceType value leaves txtTitle
             ' unchanged.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
                     TextSetter.Apply(txtTitle, StringTable2.GetString(61831))
                 Case 1
                     TextSetter.Apply(txtTitle, StringTable2.GetString(327282))
             End Select
         Else
-            ' Both cases assign the same custom title, so cboReceiptType only decides whether a
+            ' Both cases assign the same custom title, so cmbInvoiceType only decides whether a
             ' title is set at all. Values other than 0 or 1 set none.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
                     TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
                 Case 1
@@ -236,7 +236,7 @@ Partial Public Class arReceiptNormal1
                 ProtectedSelfHolder040.Apply(txtCustomerCode, "")
             End If
             ProtectedSelfHolder040.Apply(txtCustomerName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(._customerNameTextBox))))
-            ProtectedSelfHolder040.Apply(txtCustomerStreet, SelfHolder042.Invoke(Holder045.Apply(._customerAddressTextBox)))
+            ProtectedSelfHolder040.Apply(txtCustomerStreet, SelfHolder042.Invoke(Holder045.Apply(._addressTextBox)))
             test = (If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(._customerAddressTextBox)), "", ResourceReader.ReadInt32(228576) <> 0) = ResourceReader.ReadInt32(228580), 1, 0) = ResourceReader.ReadInt32(228584))
             ' The delivery label and field are shown or hidden together. The field text is only
             ' rewritten when the delivery address passes the test.
@@ -253,28 +253,28 @@ Partial Public Class arReceiptNormal1
             ' txtCustomerLocation is only set here when the test passes. The city and post code
             ' steps below read its current text back, so when this is skipped they build on
             ' whatever the control already holds.
-            If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, Holder045.Apply(._customerAddressTextBox))
+            If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, Holder045.Apply(._addressTextBox))
             ' City and post code are appended with their own separators, covering both, city
             ' alone, or post code alone. The last branch keeps the text unchanged.
-            test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228612) <> 0) = ResourceReader.ReadInt32(228616), 1, 0) = ResourceReader.ReadInt32(228620)) And (If(SlotHolder106.Invoke(Holder045.Apply(._customerPostCodeTextBox), "", ResourceReader.ReadInt32(228624) <> 0) = ResourceReader.ReadInt32(228628), 1, 0) = ResourceReader.ReadInt32(228632))
+            test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228612) <> 0) = ResourceReader.ReadInt32(228616), 1, 0) = ResourceReader.ReadInt32(228620)) And (If(SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228624) <> 0) = ResourceReader.ReadInt32(228628), 1, 0) = ResourceReader.ReadInt32(228632))
             If test Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(228636))
                 parts(ResourceReader.ReadInt32(228640)) = TextConverter.Apply(txtCustomerLocation)
                 parts(ResourceReader.ReadInt32(228644)) = StringTable2.GetString(327459)
                 parts(ResourceReader.ReadInt32(228648)) = Holder045.Apply(._customerAmphurTextBox)
                 parts(ResourceReader.ReadInt32(228652)) = StringTable2.GetString(327476)
-                parts(ResourceReader.ReadInt32(228656)) = Holder045.Apply(._customerPostCodeTextBox)
+                parts(ResourceReader.ReadInt32(228656)) = Holder045.Apply(._postCodeTextBox)
                 ProtectedSelfHolder040.Apply(txtCustomerLocation, SharedHolder031.Invoke(parts))
             Else
-                test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228660) <> 0) = ResourceReader.ReadInt32(228664), 1, 0) = ResourceReader.ReadInt32(228668)) And (SlotHolder106.Invoke(Holder045.Apply(._customerPostCodeTextBox), "", ResourceReader.ReadInt32(228672) <> 0) = ResourceReader.ReadInt32(228676))
+                test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228660) <> 0) = ResourceReader.ReadInt32(228664), 1, 0) = ResourceReader.ReadInt32(228668)) And (SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228672) <> 0) = ResourceReader.ReadInt32(228676))
                 If test Then
                     ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327459), Holder045.Apply(._customerAmphurTextBox)))
                 Else
-                    test = (SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228680) <> 0) = ResourceReader.ReadInt32(228684)) And (If(SlotHolder106.Invoke(Holder045.Apply(._customerPostCodeTextBox), "", ResourceReader.ReadInt32(228688) <> 0) = ResourceReader.ReadInt32(228692), 1, 0) = ResourceReader.ReadInt32(228696))
+                    test = (SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228680) <> 0) = ResourceReader.ReadInt32(228684)) And (If(SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228688) <> 0) = ResourceReader.ReadInt32(228692), 1, 0) = ResourceReader.ReadInt32(228696))
                     If test Then
-                        ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327476), Holder045.Apply(._customerPostCodeTextBox)))
+                        ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327476), Holder045.Apply(._postCodeTextBox)))
                     Else
-                        test = (SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228700) <> 0) = ResourceReader.ReadInt32(228704)) And (SlotHolder106.Invoke(Holder045.Apply(._customerPostCodeTextBox), "", ResourceReader.ReadInt32(228708) <> 0) = ResourceReader.ReadInt32(228712))
+                        test = (SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228700) <> 0) = ResourceReader.ReadInt32(228704)) And (SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228708) <> 0) = ResourceReader.ReadInt32(228712))
                         ' This writes the control's own text back without change.
                         If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, TextConverter.Apply(txtCustomerLocation))
                     End If

@@ -24,35 +24,35 @@ Partial Public Class arReceiptNormal3
 
         With frmInvoiceDetail
             If ._showIdCheckBox.Checked Then
-                txtItem.Text = Trim(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233664)).Value) & StringTable2.GetString(69588) & Trim(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233668)).Value)
+                txtItem.Text = Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233664)).Value) & StringTable2.GetString(69588) & Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233668)).Value)
             Else
-                txtItem.Text = Trim(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233672)).Value)
+                txtItem.Text = Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233672)).Value)
             End If
 
             ' The separator and note are added only when this cell is non-blank, so lines
             ' without one get no trailing separator.
-            If Trim(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233676)).Value) <> "" Then
+            If Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233676)).Value) <> "" Then
                 If ._chkPrintDescription.Checked Then
-                    txtItem.Text = txtItem.Text & StringTable2.GetString(130359) & Trim(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233692)).Value)
+                    txtItem.Text = txtItem.Text & StringTable2.GetString(130359) & Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233692)).Value)
                 End If
             End If
 
             ' Val gives 0 for blank or non-numeric cells, so these print as zero instead of
             ' failing.
-            txtQuantity.Text = Format(Val(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233696)).Value), StringTable2.GetString(9062))
-            txtUnit.Text = Trim(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233700)).Value)
+            txtQuantity.Text = Format(Val(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233696)).Value), StringTable2.GetString(9062))
+            txtUnit.Text = Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233700)).Value)
         End With
 
         If frmInvoiceDetail._chkPrintMoney.Checked Then
             With frmInvoiceDetail
-                txtRate.Text = Format(Val(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233704)).Value), StringTable2.GetString(9062))
+                txtRate.Text = Format(Val(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233704)).Value), StringTable2.GetString(9062))
                 If frmInvoiceDetail._discountBahtRadio.Checked Then
-                    txtDiscount.Text = Format(Val(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233708)).Value), StringTable2.GetString(9062))
+                    txtDiscount.Text = Format(Val(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233708)).Value), StringTable2.GetString(9062))
                 Else
                     ' A percentage discount is printed as stored, unformatted, with a suffix.
-                    txtDiscount.Text = .LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233712)).Value & StringTable2.GetString(10647)
+                    txtDiscount.Text = ._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233712)).Value & StringTable2.GetString(10647)
                 End If
-                txtAmount.Text = Format(Val(.LineItemsGrid.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233716)).Value), StringTable2.GetString(9062))
+                txtAmount.Text = Format(Val(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233716)).Value), StringTable2.GetString(9062))
             End With
             ' The total is parsed back from the formatted amount text and grows only while
             ' rates are shown.

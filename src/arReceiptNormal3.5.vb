@@ -242,7 +242,7 @@ Partial Public Class arReceiptNormal3
             ProtectedSelfHolder040.Invoke(txtClientCode, "")
         End If
         ProtectedSelfHolder040.Invoke(txtClientName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerNameTextBox))))
-        ProtectedSelfHolder040.Invoke(txtClientAddress, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerAddressTextBox)))
+        ProtectedSelfHolder040.Invoke(txtClientAddress, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._addressTextBox)))
 
         ' The tax id label and value are switched together, and the value is filled only in
         ' the first branch.
@@ -263,25 +263,25 @@ Partial Public Class arReceiptNormal3
         ' Every branch below starts from the text txtClientPhone already holds, so the
         ' assignment at 217 has to come first. When that check fails, phone and fax are added
         ' to whatever the control held before.
-        condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._customerPhoneTextBox), "", ResourceReader.ReadInt32(234300) <> 0) = ResourceReader.ReadInt32(234304), 1, 0) = ResourceReader.ReadInt32(234308) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234312) <> 0) = ResourceReader.ReadInt32(234316), 1, 0) = ResourceReader.ReadInt32(234320)
+        condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._telephoneTextBox), "", ResourceReader.ReadInt32(234300) <> 0) = ResourceReader.ReadInt32(234304), 1, 0) = ResourceReader.ReadInt32(234308) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234312) <> 0) = ResourceReader.ReadInt32(234316), 1, 0) = ResourceReader.ReadInt32(234320)
         If condition Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(234324))
             parts(ResourceReader.ReadInt32(234328)) = TextConverter.Invoke(txtClientPhone)
             parts(ResourceReader.ReadInt32(234332)) = StringTable2.GetString(327459)
-            parts(ResourceReader.ReadInt32(234336)) = Holder045.Invoke(invoiceForm._customerPhoneTextBox)
+            parts(ResourceReader.ReadInt32(234336)) = Holder045.Invoke(invoiceForm._telephoneTextBox)
             parts(ResourceReader.ReadInt32(234340)) = StringTable2.GetString(327476)
             parts(ResourceReader.ReadInt32(234344)) = Holder045.Invoke(invoiceForm._facsimileTextBox)
             ProtectedSelfHolder040.Invoke(txtClientPhone, SharedHolder031.Execute(parts))
         Else
-            condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._customerPhoneTextBox), "", ResourceReader.ReadInt32(234348) <> 0) = ResourceReader.ReadInt32(234352), 1, 0) = ResourceReader.ReadInt32(234356) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234360) <> 0) = ResourceReader.ReadInt32(234364)
+            condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._telephoneTextBox), "", ResourceReader.ReadInt32(234348) <> 0) = ResourceReader.ReadInt32(234352), 1, 0) = ResourceReader.ReadInt32(234356) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234360) <> 0) = ResourceReader.ReadInt32(234364)
             If condition Then
-                ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm._customerPhoneTextBox)))
+                ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm._telephoneTextBox)))
             Else
-                condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm._customerPhoneTextBox), "", ResourceReader.ReadInt32(234368) <> 0) = ResourceReader.ReadInt32(234372) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234376) <> 0) = ResourceReader.ReadInt32(234380), 1, 0) = ResourceReader.ReadInt32(234384)
+                condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm._telephoneTextBox), "", ResourceReader.ReadInt32(234368) <> 0) = ResourceReader.ReadInt32(234372) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234376) <> 0) = ResourceReader.ReadInt32(234380), 1, 0) = ResourceReader.ReadInt32(234384)
                 If condition Then
                     ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327476), Holder045.Invoke(invoiceForm._facsimileTextBox)))
                 Else
-                    condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm._customerPhoneTextBox), "", ResourceReader.ReadInt32(234388) <> 0) = ResourceReader.ReadInt32(234392) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234396) <> 0) = ResourceReader.ReadInt32(234400)
+                    condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm._telephoneTextBox), "", ResourceReader.ReadInt32(234388) <> 0) = ResourceReader.ReadInt32(234392) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234396) <> 0) = ResourceReader.ReadInt32(234400)
                     If condition Then ProtectedSelfHolder040.Invoke(txtClientPhone, TextConverter.Invoke(txtClientPhone))
                 End If
             End If

@@ -13,36 +13,36 @@ Partial Public Class arReceiptTax5x9
 
         With frmInvoiceDetail
             If ._showIdCheckBox.Checked Then
-                Me.txtDescription.Text = Trim(CStr(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236900)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236904)).Value))
+                Me.txtDescription.Text = Trim(CStr(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236900)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236904)).Value))
             Else
-                Me.txtDescription.Text = Trim(CStr(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236908)).Value))
+                Me.txtDescription.Text = Trim(CStr(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236908)).Value))
             End If
 
             ' Notes are appended only when the notes cell is non-blank and the notes option is
             ' checked.
-            If Trim(CStr(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236912)).Value)) <> "" Then
+            If Trim(CStr(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236912)).Value)) <> "" Then
                 If ._printRemarkCheckBox.Checked Then
-                    Me.txtDescription.Text = Me.txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236928)).Value))
+                    Me.txtDescription.Text = Me.txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236928)).Value))
                 End If
             End If
 
             ' CDbl raises an exception if the cell cannot convert to Double, which stops the line
             ' from printing.
-            Me.txtQuantity.Text = Format(CDbl(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236932)).Value), StringTable2.GetString(9062))
-            Me.txtCode.Text = Trim(CStr(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236936)).Value))
+            Me.txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236932)).Value), StringTable2.GetString(9062))
+            Me.txtCode.Text = Trim(CStr(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236936)).Value))
         End With
 
         If frmInvoiceDetail._chkPrintMoney.Checked Then
             With frmInvoiceDetail
-                Me.txtPrice.Text = Format(CDbl(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236940)).Value), StringTable2.GetString(9062))
+                Me.txtPrice.Text = Format(CDbl(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236940)).Value), StringTable2.GetString(9062))
 
                 If frmInvoiceDetail._discountBahtRadio.Checked Then
-                    Me.txtDiscount.Text = Format(CDbl(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236944)).Value), StringTable2.GetString(9062))
+                    Me.txtDiscount.Text = Format(CDbl(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236944)).Value), StringTable2.GetString(9062))
                 Else
-                    Me.txtDiscount.Text = .LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236948)).Value & StringTable2.GetString(10647)
+                    Me.txtDiscount.Text = ._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236948)).Value & StringTable2.GetString(10647)
                 End If
 
-                Me.txtAmount.Text = Format(CDbl(.LineItemsGrid.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236952)).Value), StringTable2.GetString(9062))
+                Me.txtAmount.Text = Format(CDbl(._dataGridView.Rows(_lineCounter).Cells(ResourceReader.ReadInt32(236952)).Value), StringTable2.GetString(9062))
             End With
             ' The total adds the amount as printed, not the raw grid value, so it matches the
             ' printed column. Hidden-price lines add nothing.

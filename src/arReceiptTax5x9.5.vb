@@ -22,7 +22,7 @@ Partial Public Class arReceiptTax5x9
         If blnFlag Then
             ' The title type minus a base from ConstantTable gives the case index. Any result
             ' outside 0 to 8 matches no Case, so lblTitle keeps its designer text and font.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ConstantTable.ReadInt32(237148)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(237148)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     ' The size comes from ReadSingle, and the style is an Int32 cast to
@@ -58,7 +58,7 @@ Partial Public Class arReceiptTax5x9
             ' This table subtracts its own base (237224), not the one used above. Cases 0, 1,
             ' 2 and 5 show the same fixed strings as the first table. Cases 3, 4, 6, 7 and 8
             ' take the heading from the invoice screen's txtTitle instead.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ConstantTable.ReadInt32(237224)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(237224)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237228), CType(ConstantTable.ReadInt32(237232), FontStyle)))

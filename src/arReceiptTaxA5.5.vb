@@ -264,9 +264,9 @@ Partial Public Class arReceiptTaxA5
         ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Call(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
         ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(invoiceForm._customerNameTextBox))))
         ProtectedSelfHolder040.Invoke(txtCustomerCode, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(invoiceForm._customerIdTextBox))))
-        ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(invoiceForm._customerPhoneTextBox)))
+        ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(invoiceForm._telephoneTextBox)))
         customerCity = SelfHolder042.Call(Holder045.Invoke(invoiceForm._customerAmphurTextBox))
-        customerPin = SelfHolder042.Call(Holder045.Invoke(invoiceForm._customerPostCodeTextBox))
+        customerPin = SelfHolder042.Call(Holder045.Invoke(invoiceForm._postCodeTextBox))
         ' The short or long label prefixes are added to city and pin only when the value
         ' passes the empty-string comparison. Otherwise the raw value is used.
         check = BoolConverter.Invoke(invoiceForm.chkShortLabels)
@@ -286,7 +286,7 @@ Partial Public Class arReceiptTaxA5
         check = SlotHolder078.Call(PloverHolder.Invoke(invoiceForm._customerNameTextBox), ResourceReader.ReadInt32(281660), ResourceReader.ReadInt32(281664) <> 0)
         ' customerCity and customerPin must already carry their prefixes here, because
         ' InstanceHolder095 combines them with the address as they stand.
-        If check Then ProtectedSelfHolder040.Invoke(txtCustomerAddress, InstanceHolder095.Call(Holder045.Invoke(invoiceForm._customerAddressTextBox), customerCity, customerPin))
+        If check Then ProtectedSelfHolder040.Invoke(txtCustomerAddress, InstanceHolder095.Call(Holder045.Invoke(invoiceForm._addressTextBox), customerCity, customerPin))
         ' The receipt date goes through more conversions than the cheque date at 231, and each
         ' date uses its own stored format argument.
         ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(invoiceForm._dateInvoicePicker)))), ResourceReader.ReadInt32(281668))))
