@@ -8,4 +8,12 @@ Friend NotInheritable Class Common
     Friend Shared Function IsFileExist(ByVal path As String) As Boolean
         Return IO.File.Exists(path)
     End Function
+
+    ''' <summary>
+    ''' The value as text; Nothing and database nulls give an empty string.
+    ''' </summary>
+    Friend Shared Function ObjectToString(ByVal value As Object) As String
+        If value Is Nothing OrElse IsDBNull(value) Then Return ""
+        Return value.ToString()
+    End Function
 End Class
