@@ -28,18 +28,18 @@ Partial Public Class arReceiptNormal2
     ''' </summary>
     Private Shared _instanceCount As Integer
 
-    Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _currentPage = _currentPage + 1
         ' With a limit of 5, fetches 1 to 5 yield rows and the sixth ends the data; a limit of 0
         ' or less yields no rows.
-        If _currentPage > CInt(gARSetup.rsDetailLines) Then
+        If _currentPage > CInt(Support.ReportContext.ActiveDocument.Settings.rsDetailLines) Then
             e.EOF = True
         Else
             e.EOF = False
         End If
     End Sub
 
-    Private Sub OnPageStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' Cycles 1, 2, 3, 4, 1; the first page after the count is 0 gets 1.
         If _instanceCount < 4 Then
             _instanceCount = _instanceCount + 1
@@ -48,7 +48,7 @@ Partial Public Class arReceiptNormal2
         End If
     End Sub
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim ps As DataDynamics.ActiveReports.PageSettings
         ps = Me.PageSettings
         ' Half a centimetre is about 0.197 inch; the bottom margin stays at zero.
@@ -59,7 +59,7 @@ Partial Public Class arReceiptNormal2
         ps.Orientation = DataDynamics.ActiveReports.Document.PageOrientation.Default
         ' Any value outside 0 to 3 leaves the paper kind unchanged and the orientation at its
         ' default.
-        Select Case CInt(GlobalVariablesModule.gARSetup.rsTypePaper)
+        Select Case CInt(Support.ReportContext.ActiveDocument.Settings.rsTypePaper)
             Case 0
                 ps.PaperKind = System.Drawing.Printing.PaperKind.A5
             Case 1
@@ -97,6 +97,6 @@ Partial Public Class arReceiptNormal2
         Me.TxtDetail18.Text = ""
         Me.TxtDetail19.Text = ""
         ' Trim drops leading and trailing spaces from the configured caption.
-        Me.LblHeaderInvoice.Text = Trim(CStr(GlobalVariablesModule.gARSetup.rsHeaderInvoice))
+        Me.LblHeaderInvoice.Text = Trim(CStr(Support.ReportContext.ActiveDocument.Settings.rsHeaderInvoice))
     End Sub
 End Class

@@ -107,6 +107,8 @@ Namespace Global.Support
             Public ShowHeaderText As Boolean
             Public IsAbroad As Boolean
             Public UseLocalLabels As Boolean
+            ''' <summary>Whether the receipts print the customer's previous balance.</summary>
+            Public ShowPreviousDue As Boolean
         End Structure
 
         Public Structure ReceiptRecord
@@ -214,6 +216,12 @@ Namespace Global.Support
             Public SlipFormat, PaperSizeOption, DiscountMode, ReceiptMode, RetentionMode As Integer
             ''' <summary>Whether the receipts print the header and the footer text.</summary>
             Public ShowHeader, ShowFooter As Boolean
+            ''' <summary>
+            ''' The company's further details that the receipts print. UseLocalLabels picks the local
+            ''' caption set for the phone numbers and the address layout.
+            ''' </summary>
+            Public Mobile, CompanyNameEnglish, TradeName, Tagline, SignatureFile, LegalForm, LicenseNo, RegistrationNo, ContactLine As String
+            Public UseLocalLabels, ShowSignature, ShowCaption, ShowPaymentDate, IsInternational As Boolean
             Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
             ''' <summary>The footer note, slogan and validity date that the printed quotations show.</summary>
             Public FooterNote As String
