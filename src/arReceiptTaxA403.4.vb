@@ -13,7 +13,7 @@ Partial Public Class arReceiptTaxA403
         ' compare flag and the expected result both come from the resource reader.
         blTest = String.Compare(txtReceiptNumber.Text, "", ResourceReader.ReadInt32(252144) <> 0) = ResourceReader.ReadInt32(252148)
         If blTest Then
-            objSalesInv = ReportContext.ActiveDocument.InvoiceForm
+            objSalesInv = ReportContext.ActiveDocument.InvoiceDetail
             txtTotal.Text = ""
             txtWithholding.Text = ""
             txtNetAmount.Text = ""
@@ -28,7 +28,7 @@ Partial Public Class arReceiptTaxA403
             txtObservation.Text = ""
             objSalesInv = InvoiceDetailFormHolder.Form
         Else
-            objInv = ReportContext.ActiveDocument.InvoiceForm
+            objInv = ReportContext.ActiveDocument.InvoiceDetail
             blTest = objInv.chkDetailed.Checked
 
             If blTest Then
@@ -168,17 +168,17 @@ Partial Public Class arReceiptTaxA403
             blShow = RecordStore.Product.ShowReceiptDate
             If blShow Then
                 ' The printed date needs both the product setting and the form checkbox.
-                blTest = ReportContext.ActiveDocument.InvoiceForm.chkPrintDate.Checked
+                blTest = ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate.Checked
                 If blTest Then
-                    lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceForm.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                    lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
                     lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252304))
                 End If
             End If
 
             ' The copy's date depends only on the form checkbox, not on the product setting.
-            blShow = ReportContext.ActiveDocument.InvoiceForm.chkPrintDate.Checked
+            blShow = ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate.Checked
             If blShow Then
-                lblDateCopy.Text = Format(ReportContext.ActiveDocument.InvoiceForm.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                lblDateCopy.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
                 lblDateCopy.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252308))
             End If
             objInv = InvoiceDetailFormHolder.Form
@@ -186,13 +186,13 @@ Partial Public Class arReceiptTaxA403
 
         ' The header, title, company and number fields below are filled in both branches.
         lblHeader.Text = "" & RecordStore.Product.HeaderText
-        intDocumentType = ReportContext.ActiveDocument.InvoiceForm.cboDocumentType.SelectedIndex
+        intDocumentType = ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType.SelectedIndex
         blShow = intDocumentType = ResourceReader.ReadInt32(252312)
         If blShow Then
             ' The title prefix depends on the document type chosen on the invoice form.
-            lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceForm.txtNumber.Text & StringTable2.GetString(10647)
+            lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail.txtNumber.Text & StringTable2.GetString(10647)
         Else
-            lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceForm.txtNumber.Text & StringTable2.GetString(10647)
+            lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail.txtNumber.Text & StringTable2.GetString(10647)
         End If
 
         txtCompanyName.Text = "" & Trim(RecordStore.Product.CompanyName)
@@ -205,6 +205,6 @@ Partial Public Class arReceiptTaxA403
             txtIssuer.Text = "" & Trim(RecordStore.Product.CompanyName)
         End If
 
-        lblNumber.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceForm.txtNumber.Text & StringTable2.GetString(10647)
+        lblNumber.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail.txtNumber.Text & StringTable2.GetString(10647)
     End Sub
 End Class

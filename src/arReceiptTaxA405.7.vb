@@ -18,12 +18,12 @@ Partial Public Class arReceiptTaxA405
         ' The checkbox is turned into 1 or 0 and compared with a value read at run time. The
         ' result chooses the branch: fixed titles from the string table, or the title typed into
         ' txtCopyTitle. From here on, flag and check are reused as scratch booleans.
-        Dim flag As Boolean = If(BoolConverter.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.chkOriginal), 1, 0) = ResourceReader.ReadInt32(260416)
+        Dim flag As Boolean = If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkOriginal), 1, 0) = ResourceReader.ReadInt32(260416)
         If flag Then
             ' The case labels are offsets from the copy number, not copy numbers. A copy number
             ' that gives an offset outside 0 to 5 matches no case, so title, subtitle, copy note
             ' and font keep their previous values.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.numCopy) - ResourceReader.ReadInt32(260420)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.numCopy) - ResourceReader.ReadInt32(260420)
                 Case 0
                     TextSetter.Apply(txtTitle, StringTable2.GetString(62000))
                     ' Every copy uses the same font family string. Each case reads its own size
@@ -74,7 +74,7 @@ Partial Public Class arReceiptTaxA405
         Else
             ' The base is read from a different slot than in the first branch. Do not assume both
             ' branches subtract the same number.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.numCopy) - ResourceReader.ReadInt32(260516)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.numCopy) - ResourceReader.ReadInt32(260516)
                 Case 0
                     TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260520), ResourceReader.ReadInt32(260524)))
@@ -123,19 +123,19 @@ Partial Public Class arReceiptTaxA405
 
         ' lblOrderNo is only changed when the test holds. Nothing here sets it back, so its state
         ' carries over to later passes.
-        flag = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNumber), "", ResourceReader.ReadInt32(260612) <> 0) = ResourceReader.ReadInt32(260616)
+        flag = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNumber), "", ResourceReader.ReadInt32(260612) <> 0) = ResourceReader.ReadInt32(260616)
         If flag Then Holder009.Apply(lblOrderNo, ResourceReader.ReadInt32(260620) <> 0)
         ' VB And does not short-circuit. The txtReference comparison runs even when _loadTokenId
         ' does not match, and comparison binds tighter than And, so this reads as (token test) And
         ' (reference test).
-        flag = _loadTokenId = ResourceReader.ReadInt32(260624) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference)), "", ResourceReader.ReadInt32(260628) <> 0) = ResourceReader.ReadInt32(260632), 1, 0) = ResourceReader.ReadInt32(260636))
+        flag = _loadTokenId = ResourceReader.ReadInt32(260624) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtReference)), "", ResourceReader.ReadInt32(260628) <> 0) = ResourceReader.ReadInt32(260632), 1, 0) = ResourceReader.ReadInt32(260636))
         If flag Then
-            TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference))
+            TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtReference))
         Else
             ' txtReference2 is only used when the first test fails. If this test fails as well,
             ' txtDocumentRef keeps its earlier text.
-            flag = If(_loadTokenId = ResourceReader.ReadInt32(260640), 1, 0) = ResourceReader.ReadInt32(260644) And If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference2)), "", ResourceReader.ReadInt32(260648) <> 0) = ResourceReader.ReadInt32(260652), 1, 0) = ResourceReader.ReadInt32(260656)
-            If flag Then TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference2))
+            flag = If(_loadTokenId = ResourceReader.ReadInt32(260640), 1, 0) = ResourceReader.ReadInt32(260644) And If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtReference2)), "", ResourceReader.ReadInt32(260648) <> 0) = ResourceReader.ReadInt32(260652), 1, 0) = ResourceReader.ReadInt32(260656)
+            If flag Then TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtReference2))
         End If
 
         ' The same DayHolder combination is built again when the picture is loaded. A change to
@@ -143,7 +143,7 @@ Partial Public Class arReceiptTaxA405
         flag = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim check As Boolean
         If flag Then
-            check = BoolConverter.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
+            check = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If check Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(260660) <> 0)
@@ -319,7 +319,7 @@ Partial Public Class arReceiptTaxA405
 
         ' All client, order and date fields below are read from the open invoice screen. It must
         ' exist when the report formats.
-        invoiceForm = ReportContext.ActiveDocument.frmInvoiceDetail
+        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
         ' txtClientRepeat gets the same client text through ClosingHolder rather than
         ' ProtectedSelfHolder040.

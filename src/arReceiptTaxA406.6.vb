@@ -17,13 +17,13 @@ Partial Public Class arReceiptTaxA406
         Dim f As frmInvoiceDetail
         ' The checkbox is turned into 1 or 0 and compared with a stored integer, so which
         ' Designation branch runs depends on that stored value and not only on the checkbox.
-        Dim g As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkTaxReceipt), 1, 0) = ResourceReader.ReadInt32(264052)
+        Dim g As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkTaxReceipt), 1, 0) = ResourceReader.ReadInt32(264052)
         Dim i As Boolean
 
         'Selon module
         If g Then
             'Designation
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboModel) - ResourceReader.ReadInt32(264056)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboModel) - ResourceReader.ReadInt32(264056)
                 ' The combo value minus a stored offset selects the case. A result outside 0 to 5
                 ' matches no case, so title, description, code and font are not set by this block
                 ' at all.
@@ -81,7 +81,7 @@ Partial Public Class arReceiptTaxA406
         Else
 
             'Designation
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboModel) - ResourceReader.ReadInt32(264152)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboModel) - ResourceReader.ReadInt32(264152)
                 ' In this branch every case except 2 takes the title from the form's
                 ' txtDesignation. Case 2 keeps the fixed title and description used in the other
                 ' branch.
@@ -138,18 +138,18 @@ Partial Public Class arReceiptTaxA406
 
         ' lblReference is touched only when this test passes. Otherwise its visibility stays as
         ' the designer or an earlier format left it.
-        g = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference), "", ResourceReader.ReadInt32(264248) <> 0) = ResourceReader.ReadInt32(264252)
+        g = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReference), "", ResourceReader.ReadInt32(264248) <> 0) = ResourceReader.ReadInt32(264252)
         If g Then Holder009.Invoke(lblReference, ResourceReader.ReadInt32(264256) <> 0)
 
         ' txtTitle is tried first and txtTitleAlt only when this test fails. If neither passes,
         ' txtReceiptTitle keeps its existing text. VB's And does not short-circuit, so both sides
         ' are always evaluated.
-        g = _reportKey = ResourceReader.ReadInt32(264260) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitle)), "", ResourceReader.ReadInt32(264264) <> 0) = ResourceReader.ReadInt32(264268), 1, 0) = ResourceReader.ReadInt32(264272)
+        g = _reportKey = ResourceReader.ReadInt32(264260) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)), "", ResourceReader.ReadInt32(264264) <> 0) = ResourceReader.ReadInt32(264268), 1, 0) = ResourceReader.ReadInt32(264272)
         If g Then
-            TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitle))
+            TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle))
         Else
-            g = If(_reportKey = ResourceReader.ReadInt32(264276), 1, 0) = ResourceReader.ReadInt32(264280) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitleAlt)), "", ResourceReader.ReadInt32(264284) <> 0) = ResourceReader.ReadInt32(264288), 1, 0) = ResourceReader.ReadInt32(264292)
-            If g Then TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitleAlt))
+            g = If(_reportKey = ResourceReader.ReadInt32(264276), 1, 0) = ResourceReader.ReadInt32(264280) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitleAlt)), "", ResourceReader.ReadInt32(264284) <> 0) = ResourceReader.ReadInt32(264288), 1, 0) = ResourceReader.ReadInt32(264292)
+            If g Then TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitleAlt))
         End If
 
         ' The file name is built from DatabaseModule.MessageText plus the product's LogoFile. The
@@ -158,7 +158,7 @@ Partial Public Class arReceiptTaxA406
         If g Then
             ' Only the path where the product logo is printed leaves the four company text boxes
             ' at their designer values. Every other path sets them with InstanceHolder126.
-            i = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkPrintLogo)
+            i = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkPrintLogo)
             If i Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(264296) <> 0)
@@ -329,7 +329,7 @@ Partial Public Class arReceiptTaxA406
         ProtectedSelfHolder040.Invoke(txtCompanyId, DayHolder.Call("", RecordStore.Product.RegistrationNumber))
 
         ' The form is taken once into f so each client field reads the same instance.
-        f = ReportContext.ActiveDocument.frmInvoiceDetail
+        f = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Call(Holder045.Invoke(f.txtClientName)))
         ' The client name goes into both the text box and lblClientName. Its visibility is decided
         ' separately by chkShowClientName below.

@@ -19,12 +19,12 @@ Partial Public Class arReceiptTaxA408
         ' UseLocalLayout picks between two tables. The first uses fixed symbol strings from
         ' StringTable2. The second builds the symbol from the form's CurrencyCode, except in case
         ' 2.
-        blnCondition = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.UseLocalLayout), 1, 0) = ConstantTable.ReadInt32(270280))
+        blnCondition = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.UseLocalLayout), 1, 0) = ConstantTable.ReadInt32(270280))
         If blnCondition Then
             ' The case key is CurrencyDigits minus an offset from ConstantTable. Only keys 0 to 5
             ' are handled. Any other key matches no case, so txtTotalNetSymbol and txtTotalNet are
             ' left untouched.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyDigits) - ConstantTable.ReadInt32(270284)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.CurrencyDigits) - ConstantTable.ReadInt32(270284)
                 Case 0
                     TextSetter.Invoke(txtTotalNetSymbol, StringTable2.GetString(62000))
                     ' Every case uses the same font name, StringTable2 entry 295511. Only the size
@@ -72,7 +72,7 @@ Partial Public Class arReceiptTaxA408
             ' This branch reads its own offset, 270380, separate from the one at 270284. The same
             ' CurrencyDigits value can therefore land on a different case than in the local-layout
             ' table.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyDigits) - ConstantTable.ReadInt32(270380)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.CurrencyDigits) - ConstantTable.ReadInt32(270380)
                 Case 0
                     ' The symbol comes from the form's CurrencyCode, so it follows the document
                     ' rather than a fixed string.
@@ -115,18 +115,18 @@ Partial Public Class arReceiptTaxA408
 
         ' txtHeaderRecTax goes through Holder009 only when the txtCode test passes. There is no
         ' else branch, so a failed test leaves it as it was.
-        blnCondition = SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCode), "", ConstantTable.ReadInt32(270476) <> 0) = ConstantTable.ReadInt32(270480)
+        blnCondition = SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCode), "", ConstantTable.ReadInt32(270476) <> 0) = ConstantTable.ReadInt32(270480)
         If blnCondition Then Holder009.Invoke(txtHeaderRecTax, ConstantTable.ReadInt32(270484) <> 0)
 
         ' txtVatLabel wins when both the _reportFlags test and its own SlotHolder106 test pass.
         ' txtVatLabelAlt is checked only after that fails. If neither passes, txtHeaderFPA keeps
         ' its previous text.
-        blnCondition = (_reportFlags = ConstantTable.ReadInt32(270488)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabel)), "", ConstantTable.ReadInt32(270492) <> 0) = ConstantTable.ReadInt32(270496), 1, 0) = ConstantTable.ReadInt32(270500))
+        blnCondition = (_reportFlags = ConstantTable.ReadInt32(270488)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtVatLabel)), "", ConstantTable.ReadInt32(270492) <> 0) = ConstantTable.ReadInt32(270496), 1, 0) = ConstantTable.ReadInt32(270500))
         If blnCondition Then
-            TextSetter.Invoke(txtHeaderFPA, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabel))
+            TextSetter.Invoke(txtHeaderFPA, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtVatLabel))
         Else
-            blnCondition = (If(_reportFlags = ConstantTable.ReadInt32(270504), 1, 0) = ConstantTable.ReadInt32(270508)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabelAlt)), "", ConstantTable.ReadInt32(270512) <> 0) = ConstantTable.ReadInt32(270516), 1, 0) = ConstantTable.ReadInt32(270520))
-            If blnCondition Then TextSetter.Invoke(txtHeaderFPA, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabelAlt))
+            blnCondition = (If(_reportFlags = ConstantTable.ReadInt32(270504), 1, 0) = ConstantTable.ReadInt32(270508)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtVatLabelAlt)), "", ConstantTable.ReadInt32(270512) <> 0) = ConstantTable.ReadInt32(270516), 1, 0) = ConstantTable.ReadInt32(270520))
+            If blnCondition Then TextSetter.Invoke(txtHeaderFPA, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtVatLabelAlt))
         End If
 
         ' The LogoPath test decides whether chkCustomLogo is consulted at all. Without it, the
@@ -135,7 +135,7 @@ Partial Public Class arReceiptTaxA408
         blnCondition = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.LogoPath))
         Dim blnFlag As Boolean
         If blnCondition Then
-            blnFlag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkCustomLogo)
+            blnFlag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkCustomLogo)
             If blnFlag Then
                 ' Same DayHolder combination as the test at 108, computed again here. If one call
                 ' changes, the other must change with it.
@@ -315,7 +315,7 @@ Partial Public Class arReceiptTaxA408
         ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Execute("", RecordStore.Defaults.TaxInfo))
 
         ' All customer fields below read from this one form reference.
-        frm = ReportContext.ActiveDocument.InvoiceForm
+        frm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(txtName, SelfHolder042.Execute(Holder045.Invoke(frm.txtName)))
         ' lblName gets the same name text as txtName, through ClosingHolder instead of
         ' ProtectedSelfHolder040.

@@ -16,7 +16,7 @@ Partial Public Class arReceiptTaxA409
         Dim blnCondition As Boolean = SlotHolder106.Call(TextConverter.Invoke(txtInvoiceNumber), "", ResourceReader.ReadInt32(273768) <> 0) = ResourceReader.ReadInt32(273772)
         Dim blnCheck As Boolean
         If blnCondition Then
-            recCreditInfo = ReportContext.ActiveDocument.InvoiceForm
+            recCreditInfo = ReportContext.ActiveDocument.InvoiceDetail
             ProtectedSelfHolder040.Invoke(txtTotalAmount, "")
             ProtectedSelfHolder040.Invoke(txtDiscountAmount, "")
             ProtectedSelfHolder040.Invoke(txtNetAmount, "")
@@ -31,7 +31,7 @@ Partial Public Class arReceiptTaxA409
             ProtectedSelfHolder040.Invoke(txtRemarks, "")
             recCreditInfo = InvoiceDetailFormHolder.Form
         Else
-            recInvoiceInfo = ReportContext.ActiveDocument.InvoiceForm
+            recInvoiceInfo = ReportContext.ActiveDocument.InvoiceDetail
             blnCondition = BoolConverter.Invoke(recInvoiceInfo.chkShowAmounts)
             If blnCondition Then
                 ProtectedSelfHolder040.Invoke(txtTotalAmount, SlotHolder026.Call(DoubleConverter.Call(Holder045.Invoke(recInvoiceInfo.txtTotalAmount)), StringTable2.GetString(9062)))
@@ -102,12 +102,12 @@ Partial Public Class arReceiptTaxA409
         End If
         ' This runs for both branches and reads the active invoice form directly, so credit notes
         ' also get payment details.
-        paymentMode = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboPaymentMode)
+        paymentMode = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboPaymentMode)
         blnCheck = paymentMode = ResourceReader.ReadInt32(273812)
         If blnCheck Then
-            TextSetter.Invoke(lblPaymentDetails, InstanceHolder095.Call(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentReference), StringTable2.GetString(10647)))
+            TextSetter.Invoke(lblPaymentDetails, InstanceHolder095.Call(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentReference), StringTable2.GetString(10647)))
         Else
-            TextSetter.Invoke(lblPaymentDetails, InstanceHolder095.Call(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentReference), StringTable2.GetString(10647)))
+            TextSetter.Invoke(lblPaymentDetails, InstanceHolder095.Call(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPaymentReference), StringTable2.GetString(10647)))
         End If
         ' This runs after both branches, so the footer note cleared for credit notes is filled
         ' again from the defaults.

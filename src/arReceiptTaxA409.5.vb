@@ -15,13 +15,13 @@ Partial Public Class arReceiptTaxA409
         Dim invoiceForm As frmInvoiceDetail
         ' The checkbox is turned into 1 or 0 and compared with a stored number. The result
         ' picks which of the two title tables below applies.
-        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkAlternateTitle), 1, 0) = ResourceReader.ReadInt32(273816))
+        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkAlternateTitle), 1, 0) = ResourceReader.ReadInt32(273816))
         If condition Then
             ' VB Select Case never falls through. A Case with no body (Case 3 here) leaves
             ' lblTitle unchanged, and so does any value with no Case at all. The offset comes
             ' from a different stored number than the one at 38, so the same Case number may
             ' stand for a different document type in each branch.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273820)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273820)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
@@ -44,7 +44,7 @@ Partial Public Class arReceiptTaxA409
             ' In this branch most types print the text typed in txtDocumentType rather than a
             ' fixed string. Only 0, 1 and 6 use fixed strings. Case 2 has no body, so it
             ' leaves lblTitle unchanged.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273824)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273824)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
@@ -69,18 +69,18 @@ Partial Public Class arReceiptTaxA409
 
         ' The series code is tested against stored values. lblNote is only touched when the
         ' test passes; otherwise it keeps its previous state.
-        condition = (SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtSeriesCode), "", ResourceReader.ReadInt32(273828) <> 0) = ResourceReader.ReadInt32(273832))
+        condition = (SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSeriesCode), "", ResourceReader.ReadInt32(273828) <> 0) = ResourceReader.ReadInt32(273832))
         If condition Then Holder009.Invoke(lblNote, ResourceReader.ReadInt32(273836) <> 0)
 
         ' VB And does not short-circuit, so the header text test runs even when
         ' _maxRowsPerPage does not match. txtHeaderB is only tried when this whole condition
         ' fails. If neither passes, lblSubtitle keeps its earlier text.
-        condition = (_maxRowsPerPage = ResourceReader.ReadInt32(273840)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderA)), "", ResourceReader.ReadInt32(273844) <> 0) = ResourceReader.ReadInt32(273848), 1, 0) = ResourceReader.ReadInt32(273852))
+        condition = (_maxRowsPerPage = ResourceReader.ReadInt32(273840)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderA)), "", ResourceReader.ReadInt32(273844) <> 0) = ResourceReader.ReadInt32(273848), 1, 0) = ResourceReader.ReadInt32(273852))
         If condition Then
-            TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderA))
+            TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderA))
         Else
-            condition = (If(_maxRowsPerPage = ResourceReader.ReadInt32(273856), 1, 0) = ResourceReader.ReadInt32(273860)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderB)), "", ResourceReader.ReadInt32(273864) <> 0) = ResourceReader.ReadInt32(273868), 1, 0) = ResourceReader.ReadInt32(273872))
-            If condition Then TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderB))
+            condition = (If(_maxRowsPerPage = ResourceReader.ReadInt32(273856), 1, 0) = ResourceReader.ReadInt32(273860)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderB)), "", ResourceReader.ReadInt32(273864) <> 0) = ResourceReader.ReadInt32(273868), 1, 0) = ResourceReader.ReadInt32(273872))
+            If condition Then TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderB))
         End If
 
         ' The logo path is built from DatabaseModule.MessageText and LogoFile. The same path
@@ -90,7 +90,7 @@ Partial Public Class arReceiptTaxA409
         If condition Then
             ' chkShowLogo only matters when the LogoFile path passes the test at 72. Otherwise
             ' the fallback image at 295691 is tried.
-            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
+            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If flag Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(273876) <> 0)
@@ -259,7 +259,7 @@ Partial Public Class arReceiptTaxA409
         ProtectedSelfHolder040.Invoke(txtTaxDetails, DayHolder.Execute("", RecordStore.Defaults.TaxDetails))
 
         ' Later fields are read through this local reference to the same form.
-        invoiceForm = ReportContext.ActiveDocument.frmInvoiceDetail
+        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtNumber)))
         ' The barcode and txtNumber take the same source text, so the printed number and the
         ' barcode match.

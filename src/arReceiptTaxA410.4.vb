@@ -15,12 +15,12 @@ Partial Public Class arReceiptTaxA410
         ' The credit-note flag chooses both the base subtracted from the receipt type and the
         ' set of titles used. With the flag on, every case takes a fixed title. With it off,
         ' cases 3, 4, 6, 7 and 8 print the text typed in txtCustomTitle instead.
-        Dim condition As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.CurrentForm.chkIsCreditNote), 1, 0) = ResourceReader.ReadInt32(277324)
+        Dim condition As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkIsCreditNote), 1, 0) = ResourceReader.ReadInt32(277324)
         If condition Then
             ' A receipt type whose offset from the base falls outside 0 to 8 matches no case,
             ' and txtDocumentTitle keeps whatever it held. For example, a selector equal to
             ' the base plus 9 sets no title at all.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.CurrentForm.cboReceiptType) - ResourceReader.ReadInt32(277328)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(277328)
                 Case 0
                     TextSetter.Invoke(txtDocumentTitle, StringTable2.GetString(325544))
                 Case 1
@@ -43,7 +43,7 @@ Partial Public Class arReceiptTaxA410
         Else
             ' This base is read separately from the one in the credit-note branch, so the same
             ' receipt type can land on different cases depending on the flag.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.CurrentForm.cboReceiptType) - ResourceReader.ReadInt32(277332)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(277332)
                 Case 0
                     TextSetter.Invoke(txtDocumentTitle, StringTable2.GetString(325544))
                 Case 1
@@ -67,18 +67,18 @@ Partial Public Class arReceiptTaxA410
 
         ' lblRectified is only changed when the rectified-number check passes; otherwise it
         ' keeps its current state.
-        condition = SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtRectified), "", ResourceReader.ReadInt32(277336) <> 0) = ResourceReader.ReadInt32(277340)
+        condition = SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRectified), "", ResourceReader.ReadInt32(277336) <> 0) = ResourceReader.ReadInt32(277340)
         If condition Then Holder009.Invoke(lblRectified, ResourceReader.ReadInt32(277344) <> 0)
 
         ' The customer line comes from txtCustomerName for one report key and from
         ' txtTradeName for the other. If the name for the active key fails its check,
         ' txtCustomerName is left as it was.
-        condition = _reportKey = ResourceReader.ReadInt32(277348) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomerName)), "", ResourceReader.ReadInt32(277352) <> 0) = ResourceReader.ReadInt32(277356), 1, 0) = ResourceReader.ReadInt32(277360)
+        condition = _reportKey = ResourceReader.ReadInt32(277348) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName)), "", ResourceReader.ReadInt32(277352) <> 0) = ResourceReader.ReadInt32(277356), 1, 0) = ResourceReader.ReadInt32(277360)
         If condition Then
-            TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomerName))
+            TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName))
         Else
-            condition = If(_reportKey = ResourceReader.ReadInt32(277364), 1, 0) = ResourceReader.ReadInt32(277368) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtTradeName)), "", ResourceReader.ReadInt32(277372) <> 0) = ResourceReader.ReadInt32(277376), 1, 0) = ResourceReader.ReadInt32(277380)
-            If condition Then TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtTradeName))
+            condition = If(_reportKey = ResourceReader.ReadInt32(277364), 1, 0) = ResourceReader.ReadInt32(277368) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTradeName)), "", ResourceReader.ReadInt32(277372) <> 0) = ResourceReader.ReadInt32(277376), 1, 0) = ResourceReader.ReadInt32(277380)
+            If condition Then TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTradeName))
         End If
 
         ' The logo is chosen in this order: the configured logo file when its check passes and
@@ -87,7 +87,7 @@ Partial Public Class arReceiptTaxA410
         condition = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile))
         Dim check As Boolean
         If condition Then
-            check = BoolConverter.Invoke(ReportContext.ActiveDocument.CurrentForm.chkShowLogo)
+            check = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If check Then
                 ' Only this branch calls AssetHolder2 and skips the InstanceHolder126 calls
                 ' further down. The name, address, data and tax id boxes therefore keep their
@@ -263,7 +263,7 @@ Partial Public Class arReceiptTaxA410
 
         ' Every field below reads from this one form reference, so all of the values come from
         ' the same screen object.
-        invoiceForm = ReportContext.ActiveDocument.CurrentForm
+        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtNumber)))
         ' barNumber receives the same number text as txtNumber. Its visibility is set later,
         ' from chkShowNumber.
