@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA403
     ''' Each call fills the fields from grid row _itemCount and then advances it, so calls must
     ''' come in row order.
     ''' </summary>
-    Private Sub DetailFormat(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DetailFormat(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.Format
         Me.txtLineNumber.Text = CStr(_pageIndex) & StringTable2.GetString(3425)
         With frmInvoiceDetail
             If .chkShowExtraDescription.Checked Then

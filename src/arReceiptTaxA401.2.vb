@@ -21,7 +21,7 @@ Partial Public Class arReceiptTaxA401
     ''' Runs once per row the report asks for; its result tells the engine whether more data
     ''' follows.
     ''' </summary>
-    Private Sub OnFetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _lastRowIndex = _lastRowIndex + Support.ConstantTable.ReadInt32(244560)
         ' Once the running index passes _pageCount, the first table flag is passed on instead of
         ' the second, which is how the feed is ended after the last row.
@@ -35,7 +35,7 @@ Partial Public Class arReceiptTaxA401
     ''' <summary>
     ''' Runs at each report start and updates the shared _pageIndex count.
     ''' </summary>
-    Private Sub OnReportStart(sender As Object, e As EventArgs)
+    Private Sub OnReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
         ' The comparison is turned into 1 or 0 before it is matched against a table value, so
         ' which branch resets the count depends on both the current count and that stored value.
         If If(_pageIndex < Support.ConstantTable.ReadInt32(244572), 1, 0) = Support.ConstantTable.ReadInt32(244576) Then

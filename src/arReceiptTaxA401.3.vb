@@ -6,7 +6,7 @@ Partial Public Class arReceiptTaxA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
 #Region "Events"
-    Private Sub OnReportStart2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             ' Stored values are centimetres; CmToInch converts them because page settings use
             ' inches.
@@ -66,7 +66,7 @@ Partial Public Class arReceiptTaxA401
     ''' Fills one detail line from the invoice grid row at _recordCount. The index is never checked
     ''' against the row count, so the grid must not change while the report runs.
     ''' </summary>
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         txtRowNumber.Text = CStr(_lastRowIndex) & StringTable2.GetString(3425)
         With frmInvoiceDetail
             If .chkShowCode.Checked Then

@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class arReceiptTaxA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub LoadTaxReceiptRows(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LoadTaxReceiptRows(ByVal sender As Object, ByVal e As EventArgs) Handles _pageFooter1.Format
         Dim frm As frmInvoiceDetail
         Dim intTaxType As Integer
         Dim cboMode As ComboBox

@@ -47,7 +47,7 @@ Partial Public Class arReceiptTaxA402
     Private WithEvents CrossSectionLine4 As DataDynamics.ActiveReports.CrossSectionLine
     Private WithEvents CrossSectionLine5 As DataDynamics.ActiveReports.CrossSectionLine
 
-    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The count advances before the limit check, so the fetch that crosses the limit already
         ' sees the new value.
         _currentPage = _currentPage + ResourceReader.ReadInt32(247872)
@@ -59,7 +59,7 @@ Partial Public Class arReceiptTaxA402
         End If
     End Sub
 
-    Private Sub HandleReportStart(ByVal sender As System.Object, ByVal eArgs As System.EventArgs)
+    Private Sub HandleReportStart(ByVal sender As System.Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         ' The inner If turns the comparison into 1 or 0, and that number is matched against the
         ' value read here to choose between resetting and advancing the shared count.
         If If(_printPass < ResourceReader.ReadInt32(247884), 1, 0) = ResourceReader.ReadInt32(247888) Then

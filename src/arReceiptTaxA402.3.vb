@@ -6,7 +6,7 @@ Partial Public Class arReceiptTaxA402
     ''' <summary>
     ''' Runs when the report starts, so page setup is applied before anything renders.
     ''' </summary>
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         Dim secDataDefault As DataDynamics.ActiveReports.PageSettings
 

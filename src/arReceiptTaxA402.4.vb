@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA402
     ''' Runs once per detail row. _rowCount is the grid row being printed, so report rows must match
     ''' dgvItems rows one to one and in order.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.Format
 
         txtNumber_Text.Text = Format(_currentPage, StringTable2.GetString(3425))
 

@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA402
     ''' title, company name and currency fields are set on every path. The amount fields are blanked
     ''' when the invoice-number test passes.
     ''' </summary>
-    Private Sub PopulateReceiptTax(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PopulateReceiptTax(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Dim formRef As frmInvoiceDetail
         Dim detailForm As frmInvoiceDetail
         Dim documentType As Integer

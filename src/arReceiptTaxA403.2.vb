@@ -6,7 +6,7 @@ Partial Public Class arReceiptTaxA403
     Private WithEvents Label18 As DataDynamics.ActiveReports.Label
     Private WithEvents Label46 As DataDynamics.ActiveReports.Label
 
-    Private Sub HandleFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' Each fetched row adds a stored step to the index, so _pageLimit is compared against
         ' this running count.
         _pageIndex = _pageIndex + Support.ConstantTable.ReadInt32(252000)
@@ -19,7 +19,7 @@ Partial Public Class arReceiptTaxA403
         End If
     End Sub
 
-    Private Sub HandleReportStart2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleReportStart2(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         ' The test becomes 1 or 0 before it is compared. A match resets the shared count to a
         ' stored start value, otherwise it grows by a stored step.
         If If(_printPass < Support.ConstantTable.ReadInt32(252012), 1, 0) = Support.ConstantTable.ReadInt32(252016) Then
@@ -29,7 +29,7 @@ Partial Public Class arReceiptTaxA403
         End If
     End Sub
 
-    Private Sub ConfigurePage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ConfigurePage(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         ' The four margin values are read from the constant table. All but the second go
         ' through InstanceHolder108.Apply before being set.

@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class arReceiptTaxA403
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
 
         Dim objSalesInv As frmInvoiceDetail, objInv As frmInvoiceDetail, intDocumentType As Integer, _
             blTest As Boolean, blShow As Boolean

@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA404
 	Private WithEvents Label20 As DataDynamics.ActiveReports.Label
 #End Region
 
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The counter is an instance field, so it keeps growing across every fetch of this report
         ' instance and starts from zero for each new instance.
         _pageIndex = _pageIndex + Support.ConstantTable.ReadInt32(256420)
@@ -22,7 +22,7 @@ Partial Public Class arReceiptTaxA404
         End If
     End Sub
 
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
 
         ' _reportCode is Shared, so every instance of this report reads and changes the same
         ' value, and it carries over from one report run to the next.
@@ -34,7 +34,7 @@ Partial Public Class arReceiptTaxA404
 
     End Sub
 
-    Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim objPageSettings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
 
         ' Three of the four values on this settings object go through Scale; the one on the next

@@ -7,7 +7,7 @@ Partial Public Class arReceiptTaxA404
     ''' Runs once per detail line and reads grid row _rowCounter, so detail lines follow the grid's
     ''' row order; the counter moves on only at the end.
     ''' </summary>
-    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 
         txtSerialNo.Text = _pageIndex & Support.StringTable2.GetString(3425)
 

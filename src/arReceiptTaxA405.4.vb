@@ -22,7 +22,7 @@ Partial Public Class arReceiptTaxA405
     ''' Runs on every fetch. _pageNumber carries over from one fetch to the next and is not reset in
     ''' this method, so its value keeps building across calls.
     ''' </summary>
-    Private Sub ReportFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub ReportFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The counter advances before the comparison, so this fetch is tested against the updated
         ' value, not the previous one.
         _pageNumber += Support.ConstantTable.ReadInt32(260212)
@@ -40,7 +40,7 @@ Partial Public Class arReceiptTaxA405
     ''' <summary>
     ''' The signature takes a plain EventArgs, so it can handle any event with that shape.
     ''' </summary>
-    Private Sub AdvanceLoadToken(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AdvanceLoadToken(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' The less-than result becomes 1 or 0 and is compared with a table entry. That entry
         ' decides which branch resets the token and which one adds to it.
         If If(_loadTokenId < Support.ConstantTable.ReadInt32(260224), 1, 0) = Support.ConstantTable.ReadInt32(260228) Then

@@ -6,7 +6,7 @@ Imports Support
 Partial Public Class arReceiptTaxA405
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Top = CmToInch(ResourceReader.ReadSingle(260240))
             .Margins.Bottom = ResourceReader.ReadSingle(260244)
@@ -61,7 +61,7 @@ Partial Public Class arReceiptTaxA405
         Me.LblReferencia.Text = frmInvoiceDetail.TxtReferencia.Text.Trim()
     End Sub
 
-    Private Sub FormatDetailRow(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatDetailRow(ByVal sender As Object, ByVal e As EventArgs) Handles DetailSection.Format
         Me.TxtNroPagina.Text = _pageNumber & StringTable2.GetString(3425)
 
         'PRODUCTOS

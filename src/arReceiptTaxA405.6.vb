@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA405
     ''' Fills the receipt from the active document's invoice detail form each time the handler
     ''' runs.
     ''' </summary>
-    Private Sub FillReceiptFields(sender As Object, e As EventArgs)
+    Private Sub FillReceiptFields(sender As Object, e As EventArgs) Handles _pageFooter1.Format
 
         Dim frmInvoiceDetailBlank As frmInvoiceDetail
         Dim frmInvoiceDetailX As frmInvoiceDetail

@@ -51,7 +51,7 @@ Partial Public Class arReceiptTaxA406
     ''' Runs once per fetch. The advanced _invoiceNumber, compared with _sourceIndex, picks which
     ''' table flag is handed to e.
     ''' </summary>
-    Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The counter moves before the test, so each fetch is judged on its updated value. Moving
         ' this below the If shifts the cutoff by one fetch.
         _invoiceNumber = _invoiceNumber + Support.ConstantTable.ReadInt32(263844)
@@ -69,7 +69,7 @@ Partial Public Class arReceiptTaxA406
     ''' <summary>
     ''' Either resets _reportKey to a table value or steps it by another, once per call.
     ''' </summary>
-    Private Sub ToggleSection(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToggleSection(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         ' The inner If yields the number 1 or 0, and that number is matched against the table
         ' entry. An entry other than 0 or 1 never matches, so the Else branch would always run.
         If If(_reportKey < Support.ConstantTable.ReadInt32(263856), 1, 0) = Support.ConstantTable.ReadInt32(263860) Then

@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA406
     ''' <summary>
     ''' Runs before rendering, so page setup and field values set here apply to every page.
     ''' </summary>
-    Private Sub ReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
         settings.Margins.Top = ActiveReport.CmToInch(Support.ResourceReader.ReadSingle(263872))
         settings.Margins.Bottom = Support.ResourceReader.ReadSingle(263876)

@@ -3,7 +3,7 @@ Partial Public Class arReceiptTaxA406
 
 #Region "Events"
 
-	Private Sub HandleDetailFormat(sender As Object, e As EventArgs)
+	Private Sub HandleDetailFormat(sender As Object, e As EventArgs) Handles DetailBand.Format
 
 		fldDescription.Text = Mid(rsData.Get_Fields("description"), 1, 50)
 		If Not frmInvoiceDetail.InstancePtr.blnOutofPage Then

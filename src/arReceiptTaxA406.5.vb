@@ -7,7 +7,7 @@ Partial Public Class arReceiptTaxA406
     ''' Fills one receipt detail line from the current document and the company settings. It runs
     ''' once for each detail line.
     ''' </summary>
-    Private Sub FormatReceiptDetail(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub FormatReceiptDetail(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles PageFooter1.Format
         Dim clearedForm, detailForm As frmInvoiceDetail
         Dim typeIndex As Integer
         ' When this test on the invoice number matches, every amount box is cleared and the notes,

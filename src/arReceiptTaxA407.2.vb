@@ -13,7 +13,7 @@ Partial Public Class arReceiptTaxA407
     ''' a limit of 18 the counter reads 6, 12 and 18 for three rows, and the fourth fetch at 24 sets
     ''' EOF. With a limit of 0 the first fetch already ends the data.
     ''' </summary>
-    Private Sub FetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub FetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
 
         _pageCounter += 6
         If _pageCounter > _pageLimit Then
@@ -29,7 +29,7 @@ Partial Public Class arReceiptTaxA407
     ''' reset to one table value when the comparison result matches another, and otherwise stepped
     ''' by a third.
     ''' </summary>
-    Private Sub UpdateToggle(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateToggle(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         If If(_defaultFlags < Support.ConstantTable.ReadInt32(266988), 1, 0) = Support.ConstantTable.ReadInt32(266992) Then
             _defaultFlags = Support.ConstantTable.ReadInt32(266996)
         Else
@@ -40,7 +40,7 @@ Partial Public Class arReceiptTaxA407
     ''' <summary>
     ''' Margins, orientation and paper kind are written into Me.PageSettings through oSetting.
     ''' </summary>
-    Private Sub ConfigurePageSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConfigurePageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim oSetting As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
         ' ActiveReports measures page settings in inches, so the centimetre values from the table
         ' pass through CmToInch.

@@ -13,7 +13,7 @@ Partial Public Class arReceiptTaxA407
     ''' Fills one detail line per call from the grid row at _detailIndex. Both _detailIndex and
     ''' _printScale keep their values between calls, so the rows are read in order.
     ''' </summary>
-    Private Sub FormatDetail(sender As Object, e As EventArgs)
+    Private Sub FormatDetail(sender As Object, e As EventArgs) Handles ReportDetail.Format
         txtCounter.Text = CStr(_pageCounter) & StringTable2.GetString(3425)
 
         With My.Forms.frmInvoiceDetail

@@ -5,7 +5,7 @@ Imports Support
 
 Partial Public Class arReceiptTaxA407
     Inherits DataDynamics.ActiveReports.ActiveReport
-    Private Sub HandleReportStart(sender As Object, e As EventArgs)
+    Private Sub HandleReportStart(sender As Object, e As EventArgs) Handles ReportPageFooter.Format
         ' With no invoice id, only the amount fields are cleared. The logo, company name and
         ' discount caption keep their designer values.
         If Me.txtInvoiceId.Text = "" Then

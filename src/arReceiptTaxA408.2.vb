@@ -42,7 +42,7 @@ Partial Public Class arReceiptTaxA408
 
 #Region "User Region"
 
-    Private Sub OnDetailFetch(sender As Object, eArgs As FetchEventArgs)
+    Private Sub OnDetailFetch(sender As Object, eArgs As FetchEventArgs) Handles Me.FetchData
         ' The counter advances before the comparison, so the first fetch already compares the
         ' incremented value against _recordCount, and every fetch counts, visible or not.
         _pageNumber = _pageNumber + Support.ConstantTable.GetValue(270088)
@@ -56,7 +56,7 @@ Partial Public Class arReceiptTaxA408
         End If
     End Sub
 
-    Private Sub OnGroupFormat(sender As Object, e As EventArgs)
+    Private Sub OnGroupFormat(sender As Object, e As EventArgs) Handles MyBase.ReportStart
         ' The comparison result becomes 1 or 0 before it is tested, so this branch only behaves as
         ' intended while the table value is 0 or 1.
         If If(_reportFlags < Support.ConstantTable.GetValue(270100), 1, 0) = Support.ConstantTable.GetValue(270104) Then
@@ -68,7 +68,7 @@ Partial Public Class arReceiptTaxA408
         End If
     End Sub
 
-    Private Sub OnReportStart(sender As Object, e As EventArgs)
+    Private Sub OnReportStart(sender As Object, e As EventArgs) Handles MyBase.ReportStart
         Dim layout As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         ' Each call takes GridHolder of the same layout object, so all four settings land on the
         ' layout fetched above.

@@ -17,7 +17,7 @@ Partial Public Class arReceiptTaxA408
 	''' <remarks>The data is populated as you go down the pages.</remarks>
 	''' <param name="sender">The source of the event.</param>
 	''' <param name="e">Event arguments with specific action.</param>
-	Private Sub FormatDetailSection(sender As Object, e As EventArgs)
+	Private Sub FormatDetailSection(sender As Object, e As EventArgs) Handles DetailSection.Format
 
 		Me.txtLineNo.Text = CStr(_pageNumber) & StringTable2.GetString(3425)
 

@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA408
     ''' block, then customer fields. Any control whose branch below does not set it keeps the value
     ''' it already had.
     ''' </summary>
-    Private Sub FormatReceiptDetail(ByVal sender As Object, ByVal eArgs As EventArgs)
+    Private Sub FormatReceiptDetail(ByVal sender As Object, ByVal eArgs As EventArgs) Handles PageHeaderSection.Format
         Dim strPhones As String
         Dim strFaxes As String
         Dim parts As String()

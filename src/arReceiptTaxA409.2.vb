@@ -29,7 +29,7 @@ Partial Public Class arReceiptTaxA409
     ''' Runs once per fetched record. RecordIndex is never reset here, so it keeps counting across
     ''' pages for as long as the instance lives.
     ''' </summary>
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         RecordIndex += Global.Support.ResourceReader.ReadInt32(273640)
         ' Records counted past _pageCount take the first visibility setting and the rest take the
         ' second, so this comparison decides which records are affected.
@@ -40,7 +40,7 @@ Partial Public Class arReceiptTaxA409
         End If
     End Sub
 
-    Private Sub OnPageStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' The If turns the comparison into 1 or 0 before it is matched against the read value, so
         ' the branch follows that value. Depending on it, the counter is either set to a fixed
         ' read value or stepped by one.

@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA409
     ''' Runs when printing starts. Page settings are applied before any page is laid out, then
     ''' every field is blanked so designer text never prints.
     ''' </summary>
-    Private Sub SetupPage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SetupPage(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Top = CmToInch(ResourceReader.ReadSingle(273668))
             .Margins.Bottom = ResourceReader.ReadSingle(273672)
@@ -63,7 +63,7 @@ Partial Public Class arReceiptTaxA409
         lblReceiptNo.Text = Trim(frmInvoiceDetail.txtInvoiceNo.Text)
     End Sub
 
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs) Handles DetailSection.Format
         txtLineNo.Text = CStr(RecordIndex) & StringTable2.GetString(3425)
         With frmInvoiceDetail
             If .chkShowItemCode.Checked Then

@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA409
     ''' other invoices get amounts or masked values, and both get payment details and the footer
     ''' note.
     ''' </summary>
-    Private Sub PopulateReceiptLines(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PopulateReceiptLines(ByVal sender As Object, ByVal e As System.EventArgs) Handles _footerSection.Format
         Dim recCreditInfo, recInvoiceInfo As frmInvoiceDetail
         Dim paymentMode As Integer
         ' When this check holds, every amount, remark and footer field is cleared, and the

@@ -6,7 +6,7 @@ Imports Support
 Partial Public Class arReceiptTaxA410
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub SetupPage(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetupPage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Top = CmToInch(ResourceReader.ReadSingle(277176))
             .Margins.Bottom = ResourceReader.ReadSingle(277180)
@@ -64,7 +64,7 @@ Partial Public Class arReceiptTaxA410
     ''' Runs for each detail line and reads the grid row at _columnIndex. An empty cell
     ''' (Nothing) makes .Value.ToString throw.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         Me.txtLineNo.Text = _lineCount & StringTable2.GetString(3425)
         With frmInvoiceDetail
             If .chkShowItemCode.Checked Then

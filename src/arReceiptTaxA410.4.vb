@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA410
     ''' branch does not touch keeps whatever it held before, so the coverage of each branch
     ''' decides the printed result.
     ''' </summary>
-    Private Sub FillReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeaderSection.Format
         Dim phoneText, mailText As String
         Dim parts As String()
         Dim invoiceForm As frmInvoiceDetail

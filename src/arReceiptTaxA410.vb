@@ -58,7 +58,7 @@ Partial Public Class arReceiptTaxA410
     ''' Runs for each record fetch. The count is advanced before it is compared, so even the first
     ''' record is tested against the already incremented value.
     ''' </summary>
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         'Control del número de registros leídos
         _lineCount = _lineCount + Support.ConstantTable.ReadInt32(277148)
         ' The comparison is strict: a count equal to _recordCount still takes the second branch,
@@ -73,7 +73,7 @@ Partial Public Class arReceiptTaxA410
 
     End Sub
 
-    Private Sub OnPageAdvance(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPageAdvance(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' The comparison becomes 1 or 0 and is matched against a table value. That value, not the
         ' operator, decides whether a key below the threshold or one at or above it resets. A
         ' table value other than 1 or 0 never matches, so the key would always advance.
