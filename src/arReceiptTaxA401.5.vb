@@ -17,7 +17,7 @@ Partial Public Class arReceiptTaxA401
         ' The tax check box picks between two title tables. Each table subtracts its own offset
         ' from the receipt type, so the Case numbers count from that offset and not from the raw
         ' combo value.
-        If If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkVat), 1, 0) = ResourceReader.ReadInt32(244804) Then
+        If If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.TaxableCheckBox), 1, 0) = ResourceReader.ReadInt32(244804) Then
             ' Visual Basic Select has no fall-through. A receipt type missing from this list, such
             ' as 2 here, leaves both title labels as designed. Case 3 sets only the subtitle and
             ' Case 4 sets only the title.
@@ -87,15 +87,15 @@ Partial Public Class arReceiptTaxA401
 
         ' The visibility of the customer code label changes only when this test passes. Otherwise
         ' it keeps its designed state.
-        If SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerCode), "", ResourceReader.ReadInt32(244816) <> 0) = ResourceReader.ReadInt32(244820) Then
+        If SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerIdTextBox), "", ResourceReader.ReadInt32(244816) <> 0) = ResourceReader.ReadInt32(244820) Then
             Holder009.Invoke(lblCustomerCode, ResourceReader.ReadInt32(244824) <> 0)
         End If
 
         ' The page index picks the remark: remark 1 on one page and remark 2 on the other. Visual
         ' Basic And evaluates both sides, so both remark boxes are read whatever the page index
         ' is.
-        If _pageIndex = ResourceReader.ReadInt32(244828) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark1)), "", ResourceReader.ReadInt32(244832) <> 0) = ResourceReader.ReadInt32(244836), 1, 0) = ResourceReader.ReadInt32(244840) Then
-            TextSetter.Invoke(txtRemark, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark1))
+        If _pageIndex = ResourceReader.ReadInt32(244828) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox)), "", ResourceReader.ReadInt32(244832) <> 0) = ResourceReader.ReadInt32(244836), 1, 0) = ResourceReader.ReadInt32(244840) Then
+            TextSetter.Invoke(txtRemark, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox))
         ElseIf If(_pageIndex = ResourceReader.ReadInt32(244844), 1, 0) = ResourceReader.ReadInt32(244848) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark2)), "", ResourceReader.ReadInt32(244852) <> 0) = ResourceReader.ReadInt32(244856), 1, 0) = ResourceReader.ReadInt32(244860) Then
             TextSetter.Invoke(txtRemark, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark2))
         End If
@@ -105,7 +105,7 @@ Partial Public Class arReceiptTaxA401
         If SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)) Then
             ' When the first check passes and the logo box is ticked, only the picture is set. The
             ' four company fields below keep their designed settings in that case.
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox) Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(244864) <> 0)
                 AssetHolder2.Invoke(picLogo)
@@ -247,11 +247,11 @@ Partial Public Class arReceiptTaxA401
         ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Call("", RecordStore.Product.TaxId))
 
         With ReportContext.ActiveDocument.InvoiceDetail
-            ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(.txtCustomerName)))
+            ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(._customerNameTextBox)))
             ' The name copy field is filled by a different call from the main name field. Its
             ' visibility is set further down from the name copy check box.
-            ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(.txtCustomerName)))
-            ProtectedSelfHolder040.Invoke(txtCustomerNo, SelfHolder042.Call(Holder045.Invoke(.txtCustomerCode)))
+            ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(._customerNameTextBox)))
+            ProtectedSelfHolder040.Invoke(txtCustomerNo, SelfHolder042.Call(Holder045.Invoke(._customerIdTextBox)))
             ' When the contact test fails, the contact field is set to an empty string rather than
             ' left with its designed text.
             If SlotHolder078.Call(PloverHolder.Invoke(.txtContact), ResourceReader.ReadInt32(245316), ResourceReader.ReadInt32(245320) <> 0) Then
@@ -259,20 +259,20 @@ Partial Public Class arReceiptTaxA401
             Else
                 ProtectedSelfHolder040.Invoke(txtContact, "")
             End If
-            ProtectedSelfHolder040.Invoke(txtAddress1, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(.txtAddress1))))
-            ProtectedSelfHolder040.Invoke(txtAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(.txtAddress2))))
-            ProtectedSelfHolder040.Invoke(txtAddress3, DayHolder.Call("", Holder045.Invoke(.txtAddress3)))
-            If SlotHolder078.Call(PloverHolder.Invoke(.txtAddress1), ResourceReader.ReadInt32(245324), ResourceReader.ReadInt32(245328) <> 0) Then
-                ProtectedSelfHolder040.Invoke(txtCustomerAddress, Holder045.Invoke(.txtAddress))
+            ProtectedSelfHolder040.Invoke(txtAddress1, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(._addressTextBox))))
+            ProtectedSelfHolder040.Invoke(txtAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(._customerAmphurTextBox))))
+            ProtectedSelfHolder040.Invoke(txtAddress3, DayHolder.Call("", Holder045.Invoke(._customerProvinceTextBox)))
+            If SlotHolder078.Call(PloverHolder.Invoke(._addressTextBox), ResourceReader.ReadInt32(245324), ResourceReader.ReadInt32(245328) <> 0) Then
+                ProtectedSelfHolder040.Invoke(txtCustomerAddress, Holder045.Invoke(._addressTextBox))
             End If
-            ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Call("", Holder045.Invoke(.txtTaxId)))
-            ProtectedSelfHolder040.Invoke(txtBranch, DayHolder.Call("", Holder045.Invoke(.txtBranch)))
+            ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Call("", Holder045.Invoke(._customerTaxIdTextBox)))
+            ProtectedSelfHolder040.Invoke(txtBranch, DayHolder.Call("", Holder045.Invoke(.txtCustomerBranch)))
             ' The document date goes through extra conversions before formatting. The due date
             ' below is formatted straight from its picker. Each takes its DateFormat from a
             ' resource value.
-            ProtectedSelfHolder040.Invoke(txtDocumentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(.dtpDocumentDate)))), CType(ResourceReader.ReadInt32(245332), DateFormat))))
-            ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(.dtpDueDate), CType(ResourceReader.ReadInt32(245336), DateFormat))))
-            ProtectedSelfHolder040.Invoke(txtDocumentNo, DayHolder.Call("", Holder045.Invoke(.txtDocumentNo)))
+            ProtectedSelfHolder040.Invoke(txtDocumentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(245332), DateFormat))))
+            ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(._dateDuePicker), CType(ResourceReader.ReadInt32(245336), DateFormat))))
+            ProtectedSelfHolder040.Invoke(txtDocumentNo, DayHolder.Call("", Holder045.Invoke(._invoiceIdTextBox)))
             ' Each field and its label are switched together so a caption never shows without its
             ' value. Both branches assign a value, so visibility does not depend on the designer
             ' here.
@@ -281,14 +281,14 @@ Partial Public Class arReceiptTaxA401
             Else
                 Holder009.Invoke(txtCustomerNameCopy, ResourceReader.ReadInt32(245344) <> 0)
             End If
-            If BoolConverter.Invoke(.chkShowDocumentDate) Then
+            If BoolConverter.Invoke(._dateInvoiceCheckBox) Then
                 Holder009.Invoke(txtDocumentDate, ResourceReader.ReadInt32(245348) <> 0)
                 Holder009.Invoke(lblDocumentDate, ResourceReader.ReadInt32(245352) <> 0)
             Else
                 Holder009.Invoke(txtDocumentDate, ResourceReader.ReadInt32(245356) <> 0)
                 Holder009.Invoke(lblDocumentDate, ResourceReader.ReadInt32(245360) <> 0)
             End If
-            If BoolConverter.Invoke(.chkShowDueDate) Then
+            If BoolConverter.Invoke(._dateDueCheckBox) Then
                 Holder009.Invoke(txtDueDate, ResourceReader.ReadInt32(245364) <> 0)
                 Holder009.Invoke(lblDueDate, ResourceReader.ReadInt32(245368) <> 0)
             Else

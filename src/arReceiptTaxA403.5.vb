@@ -12,12 +12,12 @@ Partial Public Class arReceiptTaxA403
         Dim _strPhones As String
         Dim _strContacts As String
         Dim _strParts As String()
-        If If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkOriginal), 1, 0) = ResourceReader.ReadInt32(252328) Then
+        If If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(252328) Then
             ' The print count from the invoice screen, less a stored offset, picks the copy
             ' layout. Only results 0 to 5 are handled and there is no Case Else, so any other
             ' count leaves txtCopyType, txtLblPrintStatusData and txtAdditionalCopyText with their
             ' design values.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPrintCount) - ResourceReader.ReadInt32(252332)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboCopy) - ResourceReader.ReadInt32(252332)
                 Case 0
                     TextSetter.Invoke(Me.txtCopyType, StringTable2.GetString(62000))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252336), ResourceReader.ReadInt32(252340)))
@@ -67,7 +67,7 @@ Partial Public Class arReceiptTaxA403
             ' This matches the original branch case for case, except that cases 0, 1, 3, 4 and 5
             ' take the copy title typed on the invoice screen instead of fixed text. Case 2 uses
             ' the same fixed text in both branches.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPrintCount) - ResourceReader.ReadInt32(252428)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboCopy) - ResourceReader.ReadInt32(252428)
                 Case 0
                     TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252432), ResourceReader.ReadInt32(252436)))
@@ -114,20 +114,20 @@ Partial Public Class arReceiptTaxA403
 
         ' The notes label visibility changes only when this test holds; otherwise the label stays
         ' as designed.
-        If SlotHolder106.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtNotes), "", ResourceReader.ReadInt32(252524) <> 0) = ResourceReader.ReadInt32(252528) Then Holder009.Invoke(Me.lblNotes, ResourceReader.ReadInt32(252532) <> 0)
+        If SlotHolder106.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox), "", ResourceReader.ReadInt32(252524) <> 0) = ResourceReader.ReadInt32(252528) Then Holder009.Invoke(Me.lblNotes, ResourceReader.ReadInt32(252532) <> 0)
 
         ' VB's And does not short-circuit, so both sides are always evaluated. If neither the
         ' first-pass test nor the second-pass test matches, txtPrintText keeps its design text.
-        If (_printPass = ResourceReader.ReadInt32(252536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstPrintText)), "", ResourceReader.ReadInt32(252540) <> 0) = ResourceReader.ReadInt32(252544), 1, 0) = ResourceReader.ReadInt32(252548)) Then
-            TextSetter.Invoke(Me.txtPrintText, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstPrintText))
-        ElseIf (If(_printPass = ResourceReader.ReadInt32(252552), 1, 0) = ResourceReader.ReadInt32(252556)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondPrintText)), "", ResourceReader.ReadInt32(252560) <> 0) = ResourceReader.ReadInt32(252564), 1, 0) = ResourceReader.ReadInt32(252568)) Then
-            TextSetter.Invoke(Me.txtPrintText, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondPrintText))
+        If (_printPass = ResourceReader.ReadInt32(252536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(252540) <> 0) = ResourceReader.ReadInt32(252544), 1, 0) = ResourceReader.ReadInt32(252548)) Then
+            TextSetter.Invoke(Me.txtPrintText, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
+        ElseIf (If(_printPass = ResourceReader.ReadInt32(252552), 1, 0) = ResourceReader.ReadInt32(252556)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(252560) <> 0) = ResourceReader.ReadInt32(252564), 1, 0) = ResourceReader.ReadInt32(252568)) Then
+            TextSetter.Invoke(Me.txtPrintText, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
         End If
 
         ' The logo path is built from DatabaseModule.MessageText and the file name in
         ' RecordStore.Defaults. It is rebuilt in exactly the same form when the image is loaded.
         If SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)) Then
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox) Then
                 InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(252572) <> 0)
                 AssetHolder2.Invoke(Me.picLogo)
@@ -275,31 +275,31 @@ Partial Public Class arReceiptTaxA403
         ProtectedSelfHolder040.Invoke(Me.txtCompanyFooter, DayHolder.Run("", RecordStore.Defaults.FooterText))
 
         With ReportContext.ActiveDocument.InvoiceDetail
-            ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Run(Holder045.Invoke(.txtCustomerName)))
+            ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Run(Holder045.Invoke(._customerNameTextBox)))
             ' The customer name goes into two controls through different setters. The small copy's
             ' visibility is handled by chkShowCustomer below.
-            ClosingHolder.Invoke(Me.txtCustomerNameSmall, SelfHolder042.Run(Holder045.Invoke(.txtCustomerName)))
-            ProtectedSelfHolder040.Invoke(Me.txtNotesData, SelfHolder042.Run(Holder045.Invoke(.txtNotes)))
+            ClosingHolder.Invoke(Me.txtCustomerNameSmall, SelfHolder042.Run(Holder045.Invoke(._customerNameTextBox)))
+            ProtectedSelfHolder040.Invoke(Me.txtNotesData, SelfHolder042.Run(Holder045.Invoke(._remarkTextBox)))
             ' The tax number is copied only when this test on the screen field holds. Otherwise
             ' the field is explicitly blanked so its design text never prints.
-            If SlotHolder078.Run(PloverHolder.Invoke(.txtTaxNumber), ResourceReader.ReadInt32(253024), ResourceReader.ReadInt32(253028) <> 0) Then
-                ProtectedSelfHolder040.Invoke(Me.txtTaxNumberData, SelfHolder042.Run(Holder045.Invoke(.txtTaxNumber)))
+            If SlotHolder078.Run(PloverHolder.Invoke(._customerTaxIdTextBox), ResourceReader.ReadInt32(253024), ResourceReader.ReadInt32(253028) <> 0) Then
+                ProtectedSelfHolder040.Invoke(Me.txtTaxNumberData, SelfHolder042.Run(Holder045.Invoke(._customerTaxIdTextBox)))
             Else
                 ProtectedSelfHolder040.Invoke(Me.txtTaxNumberData, "")
             End If
-            ProtectedSelfHolder040.Invoke(Me.txtAddress, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(.txtAddress))))
-            ProtectedSelfHolder040.Invoke(Me.txtCity, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(.txtCity))))
-            ProtectedSelfHolder040.Invoke(Me.txtPhoneData, DayHolder.Run("", Holder045.Invoke(.txtPhone)))
+            ProtectedSelfHolder040.Invoke(Me.txtAddress, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(._addressTextBox))))
+            ProtectedSelfHolder040.Invoke(Me.txtCity, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(._customerProvinceTextBox))))
+            ProtectedSelfHolder040.Invoke(Me.txtPhoneData, DayHolder.Run("", Holder045.Invoke(._telephoneTextBox)))
             ' txtAddressInfo is set only when the address test holds. Otherwise it keeps its
             ' design value.
-            If SlotHolder078.Run(PloverHolder.Invoke(.txtAddress), ResourceReader.ReadInt32(253032), ResourceReader.ReadInt32(253036) <> 0) Then ProtectedSelfHolder040.Invoke(Me.txtAddressInfo, Holder045.Invoke(.txtCompanyInfo))
+            If SlotHolder078.Run(PloverHolder.Invoke(._addressTextBox), ResourceReader.ReadInt32(253032), ResourceReader.ReadInt32(253036) <> 0) Then ProtectedSelfHolder040.Invoke(Me.txtAddressInfo, Holder045.Invoke(.txtCompanyInfo))
             ProtectedSelfHolder040.Invoke(Me.txtProfessionData, DayHolder.Run("", Holder045.Invoke(.txtProfession)))
             ProtectedSelfHolder040.Invoke(Me.txtTaxOfficeData, DayHolder.Run("", Holder045.Invoke(.txtTaxOffice)))
             ' The date control's value is converted through several steps before being formatted
             ' with a stored format argument. The time control is formatted directly.
-            ProtectedSelfHolder040.Invoke(Me.txtIssueDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder070.Run(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(.dtpIssueDate)))), ResourceReader.ReadInt32(253040))))
-            ProtectedSelfHolder040.Invoke(Me.txtIssueTime, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(.dtpIssueTime), ResourceReader.ReadInt32(253044))))
-            ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, DayHolder.Run("", Holder045.Invoke(.txtTotalAmount)))
+            ProtectedSelfHolder040.Invoke(Me.txtIssueDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder070.Run(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(._dateInvoicePicker)))), ResourceReader.ReadInt32(253040))))
+            ProtectedSelfHolder040.Invoke(Me.txtIssueTime, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(.dtpTime), ResourceReader.ReadInt32(253044))))
+            ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, DayHolder.Run("", Holder045.Invoke(._grandTotalTextBox)))
             ' Each checkbox switches a value control, and for date and time its label as well,
             ' within the same branch.
             If BoolConverter.Invoke(.chkShowCustomer) Then
@@ -307,7 +307,7 @@ Partial Public Class arReceiptTaxA403
             Else
                 Holder009.Invoke(Me.txtCustomerNameSmall, ResourceReader.ReadInt32(253052) <> 0)
             End If
-            If BoolConverter.Invoke(.chkShowDate) Then
+            If BoolConverter.Invoke(._dateInvoiceCheckBox) Then
                 Holder009.Invoke(Me.txtIssueDate, ResourceReader.ReadInt32(253056) <> 0)
                 Holder009.Invoke(Me.lblIssueDate, ResourceReader.ReadInt32(253060) <> 0)
             Else

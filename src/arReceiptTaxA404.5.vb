@@ -35,13 +35,13 @@ Partial Public Class arReceiptTaxA404
             frmDetails = Support.ReportContext.ActiveDocument.InvoiceDetail
             ' When the form's print-amounts box is ticked, the figures are formatted. When it
             ' is not, the form's placeholder text is shown instead.
-            bTest = Support.BoolConverter.Invoke(frmDetails.chkPrintAmounts)
+            bTest = Support.BoolConverter.Invoke(frmDetails._chkPrintMoney)
             If bTest Then
                 ' CDbl throws if the form field is empty or not numeric, so every amount field
                 ' must hold a number whenever amounts are printed.
-                txtGrossAmount.Text = Format(CDbl(frmDetails.txtGrossAmount.Text), Support.StringTable2.GetString(9062))
-                txtVatAmount.Text = Format(CDbl(frmDetails.txtVatAmount.Text), Support.StringTable2.GetString(9062))
-                lblVatRate.Text = Support.StringTable2.GetString(295484) & frmDetails.txtVatRate.Text & Support.StringTable2.GetString(10647)
+                txtGrossAmount.Text = Format(CDbl(frmDetails._netTotalTextBox.Text), Support.StringTable2.GetString(9062))
+                txtVatAmount.Text = Format(CDbl(frmDetails._vatTextBox.Text), Support.StringTable2.GetString(9062))
+                lblVatRate.Text = Support.StringTable2.GetString(295484) & frmDetails._vatRateTextBox.Text & Support.StringTable2.GetString(10647)
                 txtWithholdingAmount.Text = Format(CDbl(frmDetails.txtWithholdingAmount.Text), Support.StringTable2.GetString(9062))
                 txtStampDutyAmount.Text = Format(CDbl(frmDetails.txtStampDuty.Text), Support.StringTable2.GetString(9062))
                 ' This receipt-type comparison decides only whether stamp duty is subtracted
@@ -52,9 +52,9 @@ Partial Public Class arReceiptTaxA404
                     ' uses the rounding the format produced, not the form's raw values. With
                     ' gross 1000, VAT 160, withholding 30 and stamp 5, net is 805 here and 810
                     ' in the other branch.
-                    txtNetAmount.Text = Format(CDbl(frmDetails.txtGrossAmount.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text) - CDbl(txtStampDutyAmount.Text), Support.StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(frmDetails._netTotalTextBox.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text) - CDbl(txtStampDutyAmount.Text), Support.StringTable2.GetString(9062))
                 Else
-                    txtNetAmount.Text = Format(CDbl(frmDetails.txtGrossAmount.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text), Support.StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(frmDetails._netTotalTextBox.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text), Support.StringTable2.GetString(9062))
                 End If
                 ' Payable is copied from the form, not derived from net, so the two can differ
                 ' on the printed receipt.
@@ -65,27 +65,27 @@ Partial Public Class arReceiptTaxA404
             Else
                 ' Every amount box shows the same placeholder. The VAT rate label is still
                 ' filled, and only the amount in words is emptied.
-                txtGrossAmount.Text = frmDetails.txtEmptyAmount.Text
-                txtVatAmount.Text = frmDetails.txtEmptyAmount.Text
-                lblVatRate.Text = Support.StringTable2.GetString(295484) & frmDetails.txtVatRate.Text & Support.StringTable2.GetString(10647)
-                txtWithholdingAmount.Text = frmDetails.txtEmptyAmount.Text
-                txtStampDutyAmount.Text = frmDetails.txtEmptyAmount.Text
-                txtNetAmount.Text = frmDetails.txtEmptyAmount.Text
-                txtPayableAmount.Text = frmDetails.txtEmptyAmount.Text
+                txtGrossAmount.Text = frmDetails.txtEmptyValue.Text
+                txtVatAmount.Text = frmDetails.txtEmptyValue.Text
+                lblVatRate.Text = Support.StringTable2.GetString(295484) & frmDetails._vatRateTextBox.Text & Support.StringTable2.GetString(10647)
+                txtWithholdingAmount.Text = frmDetails.txtEmptyValue.Text
+                txtStampDutyAmount.Text = frmDetails.txtEmptyValue.Text
+                txtNetAmount.Text = frmDetails.txtEmptyValue.Text
+                txtPayableAmount.Text = frmDetails.txtEmptyValue.Text
                 txtAmountInWords.Text = ""
             End If
 
             'Comments
-            bTest = Support.BoolConverter.Invoke(frmDetails.chkPrintComments)
+            bTest = Support.BoolConverter.Invoke(frmDetails._printRemarkCheckBox)
             If bTest Then
                 ' Concatenating with "" gives an empty string when the call returns Nothing.
-                txtComments.Text = "" & Support.PolicyHolder.Invoke(Support.SelfHolder042.Invoke(frmDetails.txtComments.Text, Support.StringTable2.GetString(232), ""))
+                txtComments.Text = "" & Support.PolicyHolder.Invoke(Support.SelfHolder042.Invoke(frmDetails._remarkTextBox.Text, Support.StringTable2.GetString(232), ""))
             Else
                 txtComments.Text = ""
             End If
 
             'Payment method
-            Select Case Support.ReceiptHolder.Invoke(frmDetails.cboPaymentMethod)
+            Select Case Support.ReceiptHolder.Invoke(frmDetails._payMethodComboBox)
                 ' Only methods 2 to 4 copy the bank name and cheque number and set their
                 ' captions. Methods 0 and 1 leave those fields as designed. A value outside 0
                 ' to 4 changes no payment label.
@@ -104,8 +104,8 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256608) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256612) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256616) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
-                    txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
+                    txtBankName.Text = Support.Holder116.Invoke(frmDetails._bankComboBox)
+                    txtChequeNumber.Text = frmDetails._bankRefTextBox.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256620) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256624) <> 0
                 Case 3
@@ -113,8 +113,8 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256632) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256636) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256640) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
-                    txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
+                    txtBankName.Text = Support.Holder116.Invoke(frmDetails._bankComboBox)
+                    txtChequeNumber.Text = frmDetails._bankRefTextBox.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256644) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256648) <> 0
                 Case 4
@@ -122,13 +122,13 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256656) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256660) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256664) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
-                    txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
+                    txtBankName.Text = Support.Holder116.Invoke(frmDetails._bankComboBox)
+                    txtChequeNumber.Text = frmDetails._bankRefTextBox.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256668) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256672) <> 0
             End Select
             ' The payment description is copied whatever the payment method is.
-            txtPaymentDescription.Text = frmDetails.txtPaymentDescription.Text
+            txtPaymentDescription.Text = frmDetails.txtPaymentDetails.Text
 
             'Logo
             bTest = Support.RecordStore.Product.PrintLogo
@@ -188,15 +188,15 @@ Partial Public Class arReceiptTaxA404
             If bShow Then
                 ' The top date needs both the product setting and the form's print-date box.
                 ' The bottom date below needs only the box.
-                bTest = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate)
+                bTest = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox)
                 If bTest Then
-                    lblDateTop.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.dtpDate), Support.StringTable2.GetString(22572))
+                    lblDateTop.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker), Support.StringTable2.GetString(22572))
                     lblDateTop.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256720))
                 End If
             End If
-            bShow = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate)
+            bShow = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox)
             If bShow Then
-                lblDateBottom.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.dtpDate), Support.StringTable2.GetString(22572))
+                lblDateBottom.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker), Support.StringTable2.GetString(22572))
                 lblDateBottom.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256724))
             End If
             frmDetails = Support.InvoiceDetailFormHolder.Form
@@ -211,9 +211,9 @@ Partial Public Class arReceiptTaxA404
         ' one prefix.
         bShow = lReceiptType = Support.ResourceReader.ReadInt32(256728)
         If bShow Then
-            lblReceiptNumberTop.Text = Support.StringTable2.GetString(323279) & Support.ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & Support.StringTable2.GetString(10647)
+            lblReceiptNumberTop.Text = Support.StringTable2.GetString(323279) & Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & Support.StringTable2.GetString(10647)
         Else
-            lblReceiptNumberTop.Text = Support.StringTable2.GetString(295544) & Support.ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & Support.StringTable2.GetString(10647)
+            lblReceiptNumberTop.Text = Support.StringTable2.GetString(295544) & Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & Support.StringTable2.GetString(10647)
         End If
         ' Because this runs after both branches, it refills the contact box that the blank
         ' branch cleared.
@@ -225,7 +225,7 @@ Partial Public Class arReceiptTaxA404
         Else
             txtAlternateContact.Text = "" & Support.SelfHolder042.Invoke(Support.RecordStore.Product.ContactLine)
         End If
-        lblReceiptNumberBottom.Text = Support.StringTable2.GetString(326240) & Support.ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & Support.StringTable2.GetString(10647)
+        lblReceiptNumberBottom.Text = Support.StringTable2.GetString(326240) & Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & Support.StringTable2.GetString(10647)
     End Sub
 
 End Class

@@ -140,7 +140,7 @@ Partial Public Class arReceiptTaxA404
 		' and LogoFile passes and chkShowLogo is checked. Otherwise the code falls back to the
 		' file from string 295691, then to LogoImageHolder.LogoImage.
 		If SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)) Then
-			If BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
+			If BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox) Then
 				InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
 				Holder009.Apply(picLogo, ResourceReader.ReadInt32(256988) <> 0)
 				' In this path only, AssetHolder2 is applied instead of RouteHolder. The four
@@ -287,42 +287,42 @@ Partial Public Class arReceiptTaxA404
 		With ReportContext.ActiveDocument.InvoiceDetail
 			' The same invoice number feeds both the text and the barcode. The barcode's
 			' visibility is decided further down by chkPrintBarcode.
-			ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
-			ClosingHolder.Apply(bcInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
+			ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(._invoiceIdTextBox)))
+			ClosingHolder.Apply(bcInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(._invoiceIdTextBox)))
 			ProtectedSelfHolder040.Apply(txtControlNumber, SelfHolder042.Invoke(Holder045.Apply(.txtControlNo)))
 			' The order number is printed only when this test on txtOrderNo passes. Otherwise it
 			' is cleared so earlier text does not remain.
-			If SlotHolder078.Invoke(PloverHolder.Apply(.txtOrderNo), ResourceReader.ReadInt32(257440), ResourceReader.ReadInt32(257444) <> 0) Then
-				ProtectedSelfHolder040.Apply(txtOrderNumber, SelfHolder042.Invoke(Holder045.Apply(.txtOrderNo)))
+			If SlotHolder078.Invoke(PloverHolder.Apply(.txtOrderNumber), ResourceReader.ReadInt32(257440), ResourceReader.ReadInt32(257444) <> 0) Then
+				ProtectedSelfHolder040.Apply(txtOrderNumber, SelfHolder042.Invoke(Holder045.Apply(.txtOrderNumber)))
 			Else
 				ProtectedSelfHolder040.Apply(txtOrderNumber, "")
 			End If
 			ProtectedSelfHolder040.Apply(txtSellerCode, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(.txtSellerCode))))
-			ProtectedSelfHolder040.Apply(txtSellerName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(.txtSellerName))))
+			ProtectedSelfHolder040.Apply(txtSellerName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(._employeeNameTextBox))))
 			ProtectedSelfHolder040.Apply(txtWarehouse, DayHolder.Invoke("", Holder045.Apply(.txtWarehouseName)))
 			' txtReference is set only when this test on the seller code passes. Otherwise it
 			' keeps its previous text.
 			If SlotHolder078.Invoke(PloverHolder.Apply(.txtSellerCode), ResourceReader.ReadInt32(257448), ResourceReader.ReadInt32(257452) <> 0) Then
 				' The reference is taken from the window's txtAddress, not from a reference field.
-				ProtectedSelfHolder040.Apply(txtReference, Holder045.Apply(.txtAddress))
+				ProtectedSelfHolder040.Apply(txtReference, Holder045.Apply(._addressTextBox))
 			End If
-			ProtectedSelfHolder040.Apply(txtPaymentTerms, DayHolder.Invoke("", Holder045.Apply(.txtPaymentTermsDesc)))
-			ProtectedSelfHolder040.Apply(txtCurrency, DayHolder.Invoke("", Holder045.Apply(.txtCurrencyDesc)))
+			ProtectedSelfHolder040.Apply(txtPaymentTerms, DayHolder.Invoke("", Holder045.Apply(._conditionTextBox)))
+			ProtectedSelfHolder040.Apply(txtCurrency, DayHolder.Invoke("", Holder045.Apply(.CurrencyComboBox)))
 			' The due date goes through more conversion steps than the delivery date below. Both
 			' use a date format read from resources.
-			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(.dtpDueDate)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
+			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(._dateDuePicker)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
 			ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(.dtpDeliveryDate), CType(ResourceReader.ReadInt32(257460), DateFormat))))
-			ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(.txtNotes)))
+			ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(._remarkTextBox)))
 			' Both branches set visibility explicitly, so the state never carries over from a
 			' previous receipt.
-			If BoolConverter.Apply(.chkPrintBarcode) Then
+			If BoolConverter.Apply(._printBarcodeCheckBox) Then
 				Holder009.Apply(bcInvoiceNumber, ResourceReader.ReadInt32(257464) <> 0)
 			Else
 				Holder009.Apply(bcInvoiceNumber, ResourceReader.ReadInt32(257468) <> 0)
 			End If
 			' The date value and its label are always shown or hidden together. Change both lines
 			' when changing either.
-			If BoolConverter.Apply(.chkDueDate) Then
+			If BoolConverter.Apply(._dateDueCheckBox) Then
 				Holder009.Apply(txtDueDate, ResourceReader.ReadInt32(257472) <> 0)
 				Holder009.Apply(lblDueDate, ResourceReader.ReadInt32(257476) <> 0)
 			Else
@@ -330,7 +330,7 @@ Partial Public Class arReceiptTaxA404
 				Holder009.Apply(lblDueDate, ResourceReader.ReadInt32(257484) <> 0)
 			End If
 			' This uses the same pairing as the due date, controlled by chkDeliveryDate.
-			If BoolConverter.Apply(.chkDeliveryDate) Then
+			If BoolConverter.Apply(.chkShowDeliveryDate) Then
 				Holder009.Apply(txtDeliveryDate, ResourceReader.ReadInt32(257488) <> 0)
 				Holder009.Apply(lblDeliveryDate, ResourceReader.ReadInt32(257492) <> 0)
 			Else

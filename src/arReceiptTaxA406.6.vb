@@ -138,18 +138,18 @@ Partial Public Class arReceiptTaxA406
 
         ' lblReference is touched only when this test passes. Otherwise its visibility stays as
         ' the designer or an earlier format left it.
-        g = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReference), "", ResourceReader.ReadInt32(264248) <> 0) = ResourceReader.ReadInt32(264252)
+        g = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox), "", ResourceReader.ReadInt32(264248) <> 0) = ResourceReader.ReadInt32(264252)
         If g Then Holder009.Invoke(lblReference, ResourceReader.ReadInt32(264256) <> 0)
 
         ' txtTitle is tried first and txtTitleAlt only when this test fails. If neither passes,
         ' txtReceiptTitle keeps its existing text. VB's And does not short-circuit, so both sides
         ' are always evaluated.
-        g = _reportKey = ResourceReader.ReadInt32(264260) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)), "", ResourceReader.ReadInt32(264264) <> 0) = ResourceReader.ReadInt32(264268), 1, 0) = ResourceReader.ReadInt32(264272)
+        g = _reportKey = ResourceReader.ReadInt32(264260) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(264264) <> 0) = ResourceReader.ReadInt32(264268), 1, 0) = ResourceReader.ReadInt32(264272)
         If g Then
-            TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle))
+            TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
         Else
-            g = If(_reportKey = ResourceReader.ReadInt32(264276), 1, 0) = ResourceReader.ReadInt32(264280) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitleAlt)), "", ResourceReader.ReadInt32(264284) <> 0) = ResourceReader.ReadInt32(264288), 1, 0) = ResourceReader.ReadInt32(264292)
-            If g Then TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitleAlt))
+            g = If(_reportKey = ResourceReader.ReadInt32(264276), 1, 0) = ResourceReader.ReadInt32(264280) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(264284) <> 0) = ResourceReader.ReadInt32(264288), 1, 0) = ResourceReader.ReadInt32(264292)
+            If g Then TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
         End If
 
         ' The file name is built from DatabaseModule.MessageText plus the product's LogoFile. The
@@ -158,7 +158,7 @@ Partial Public Class arReceiptTaxA406
         If g Then
             ' Only the path where the product logo is printed leaves the four company text boxes
             ' at their designer values. Every other path sets them with InstanceHolder126.
-            i = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkPrintLogo)
+            i = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If i Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(264296) <> 0)
@@ -330,11 +330,11 @@ Partial Public Class arReceiptTaxA406
 
         ' The form is taken once into f so each client field reads the same instance.
         f = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Call(Holder045.Invoke(f.txtClientName)))
+        ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Call(Holder045.Invoke(f._customerNameTextBox)))
         ' The client name goes into both the text box and lblClientName. Its visibility is decided
         ' separately by chkShowClientName below.
-        ClosingHolder.Invoke(lblClientName, SelfHolder042.Call(Holder045.Invoke(f.txtClientName)))
-        ProtectedSelfHolder040.Invoke(txtReferenceValue, SelfHolder042.Call(Holder045.Invoke(f.txtReference)))
+        ClosingHolder.Invoke(lblClientName, SelfHolder042.Call(Holder045.Invoke(f._customerNameTextBox)))
+        ProtectedSelfHolder040.Invoke(txtReferenceValue, SelfHolder042.Call(Holder045.Invoke(f._referenceDocTextBox)))
         ' The else branch clears txtCivility, so the field never keeps a value from an earlier
         ' format when the test fails.
         i = SlotHolder078.Call(PloverHolder.Invoke(f.cboCivility), ResourceReader.ReadInt32(264748), ResourceReader.ReadInt32(264752) <> 0)
@@ -343,25 +343,25 @@ Partial Public Class arReceiptTaxA406
         Else
             ProtectedSelfHolder040.Invoke(txtCivility, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(f.txtClientAddress))))
-        ProtectedSelfHolder040.Invoke(txtClientAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(f.txtClientAddress2))))
-        ProtectedSelfHolder040.Invoke(txtClientZipCode, DayHolder.Call("", Holder045.Invoke(f.txtClientZipCode)))
+        ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(f._addressTextBox))))
+        ProtectedSelfHolder040.Invoke(txtClientAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(f._customerAmphurTextBox))))
+        ProtectedSelfHolder040.Invoke(txtClientZipCode, DayHolder.Call("", Holder045.Invoke(f._postCodeTextBox)))
         ' The test reads f.txtClientAddress but the value written comes from f.txtAddress. When
         ' the test fails, txtAddressOther is not written and keeps its earlier text.
-        i = SlotHolder078.Call(PloverHolder.Invoke(f.txtClientAddress), ResourceReader.ReadInt32(264756), ResourceReader.ReadInt32(264760) <> 0)
-        If i Then ProtectedSelfHolder040.Invoke(txtAddressOther, Holder045.Invoke(f.txtAddress))
-        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Call("", Holder045.Invoke(f.txtClientCity)))
-        ProtectedSelfHolder040.Invoke(txtClientCountry, DayHolder.Call("", Holder045.Invoke(f.txtClientCountry)))
+        i = SlotHolder078.Call(PloverHolder.Invoke(f._addressTextBox), ResourceReader.ReadInt32(264756), ResourceReader.ReadInt32(264760) <> 0)
+        If i Then ProtectedSelfHolder040.Invoke(txtAddressOther, Holder045.Invoke(f._addressTextBox))
+        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Call("", Holder045.Invoke(f._customerProvinceTextBox)))
+        ProtectedSelfHolder040.Invoke(txtClientCountry, DayHolder.Call("", Holder045.Invoke(f.txtCountry)))
         ' The payment date passes through three conversions before formatting, while the receipt
         ' date below is formatted straight from its picker. Each uses its own stored DateFormat
         ' value.
-        ProtectedSelfHolder040.Invoke(txtPaymentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(f.dtpPaymentDate)))), CType(ResourceReader.ReadInt32(264764), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(f.dtpReceiptDate), CType(ResourceReader.ReadInt32(264768), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtPaymentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(f._datePaidPicker)))), CType(ResourceReader.ReadInt32(264764), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(f._dateInvoicePicker), CType(ResourceReader.ReadInt32(264768), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Call("", Holder045.Invoke(f.txtAmountInWords)))
 
         ' Each option checkbox sets visibility from one of two stored values, and for the dates
         ' the value and its label always change together.
-        i = BoolConverter.Invoke(f.chkShowClientName)
+        i = BoolConverter.Invoke(f.chkShowCustomer)
         If i Then
             Holder009.Invoke(lblClientName, ResourceReader.ReadInt32(264772) <> 0)
         Else
@@ -377,7 +377,7 @@ Partial Public Class arReceiptTaxA406
             Holder009.Invoke(lblPaymentDate, ResourceReader.ReadInt32(264792) <> 0)
         End If
 
-        i = BoolConverter.Invoke(f.chkShowReceiptDate)
+        i = BoolConverter.Invoke(f._dateInvoiceCheckBox)
         If i Then
             Holder009.Invoke(txtReceiptDate, ResourceReader.ReadInt32(264796) <> 0)
             Holder009.Invoke(lblReceiptDate, ResourceReader.ReadInt32(264800) <> 0)

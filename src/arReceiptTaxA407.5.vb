@@ -21,9 +21,9 @@ Partial Public Class arReceiptTaxA407
         ' values from the doc-type index. The same Case number can therefore mean a different
         ' combo entry in each block. An index outside the listed cases leaves lblDocTitle with
         ' its designer text.
-        Dim bFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkTaxInvoice), 1, 0) = ConstantTable.ReadInt32(267148)
+        Dim bFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkTaxReceipt), 1, 0) = ConstantTable.ReadInt32(267148)
         If bFlag Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocType) - ConstantTable.ReadInt32(267152)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ConstantTable.ReadInt32(267152)
                 Case 0
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61895))
                 Case 1
@@ -45,7 +45,7 @@ Partial Public Class arReceiptTaxA407
         Else
             ' In this branch most cases print the user-typed txtDocTitle. Only 0, 1 and 6 use
             ' fixed table strings, the same ones the tax branch uses for those numbers.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocType) - ConstantTable.ReadInt32(267156)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ConstantTable.ReadInt32(267156)
                 Case 0
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61895))
                 Case 1
@@ -71,17 +71,17 @@ Partial Public Class arReceiptTaxA407
 
 #Region "Note and Reference"
         ' There is no Else, so lblNote's visibility changes only when the comparison holds.
-        bFlag = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtNote), "", ConstantTable.ReadInt32(267160) <> 0) = ConstantTable.ReadInt32(267164)
+        bFlag = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox), "", ConstantTable.ReadInt32(267160) <> 0) = ConstantTable.ReadInt32(267164)
         If bFlag Then Holder009.Invoke(lblNote, ConstantTable.ReadInt32(267168) <> 0)
         ' And does not short-circuit here, so the PO-number comparison runs even when the
         ' _defaultFlags test fails. The reference number is only tried when this test fails,
         ' and if neither holds txtReference keeps its designer text.
-        bFlag = _defaultFlags = ConstantTable.ReadInt32(267172) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPoNo)), "", ConstantTable.ReadInt32(267176) <> 0) = ConstantTable.ReadInt32(267180), 1, 0) = ConstantTable.ReadInt32(267184)
+        bFlag = _defaultFlags = ConstantTable.ReadInt32(267172) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNumber)), "", ConstantTable.ReadInt32(267176) <> 0) = ConstantTable.ReadInt32(267180), 1, 0) = ConstantTable.ReadInt32(267184)
         If bFlag Then
-            TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPoNo))
+            TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNumber))
         Else
-            bFlag = If(_defaultFlags = ConstantTable.ReadInt32(267188), 1, 0) = ConstantTable.ReadInt32(267192) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRefNo)), "", ConstantTable.ReadInt32(267196) <> 0) = ConstantTable.ReadInt32(267200), 1, 0) = ConstantTable.ReadInt32(267204)
-            If bFlag Then TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRefNo))
+            bFlag = If(_defaultFlags = ConstantTable.ReadInt32(267188), 1, 0) = ConstantTable.ReadInt32(267192) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox)), "", ConstantTable.ReadInt32(267196) <> 0) = ConstantTable.ReadInt32(267200), 1, 0) = ConstantTable.ReadInt32(267204)
+            If bFlag Then TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox))
         End If
 #End Region
 
@@ -92,7 +92,7 @@ Partial Public Class arReceiptTaxA407
         bFlag = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim bCheck As Boolean
         If bFlag Then
-            bCheck = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkCompanyLogo)
+            bCheck = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If bCheck Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ConstantTable.ReadInt32(267208) <> 0)
@@ -264,11 +264,11 @@ Partial Public Class arReceiptTaxA407
         ' frm is the same form reached through ReportContext above. Caching it keeps the
         ' customer reads short.
         frm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frm.txtCustomerName)))
+        ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frm._customerNameTextBox)))
         ' The copy name is always filled in. Whether it shows is decided by chkShowCopyName
         ' below.
-        ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(frm.txtCustomerName)))
-        ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Call(Holder045.Invoke(frm.txtNote)))
+        ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(frm._customerNameTextBox)))
+        ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Call(Holder045.Invoke(frm._remarkTextBox)))
         ' The Else clears the branch box explicitly, so a failed check prints an empty box
         ' instead of the designer text.
         bCheck = SlotHolder078.Call(PloverHolder.Invoke(frm.txtCustomerBranch), ConstantTable.ReadInt32(267660), ConstantTable.ReadInt32(267664) <> 0)
@@ -277,31 +277,31 @@ Partial Public Class arReceiptTaxA407
         Else
             ProtectedSelfHolder040.Invoke(txtCustomerBranch, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtAddress1, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frm.txtAddress1))))
-        ProtectedSelfHolder040.Invoke(txtAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frm.txtAddress2))))
-        ProtectedSelfHolder040.Invoke(txtAddress3, DayHolder.Call("", Holder045.Invoke(frm.txtAddressLine3)))
+        ProtectedSelfHolder040.Invoke(txtAddress1, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frm._addressTextBox))))
+        ProtectedSelfHolder040.Invoke(txtAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frm._customerAmphurTextBox))))
+        ProtectedSelfHolder040.Invoke(txtAddress3, DayHolder.Call("", Holder045.Invoke(frm._customerProvinceTextBox)))
         ' No Else here: txtAddress4 keeps its designer text when the txtAddress1 check fails.
         ' The text comes from frm.txtAddress, not from a numbered address box.
-        bCheck = SlotHolder078.Call(PloverHolder.Invoke(frm.txtAddress1), ConstantTable.ReadInt32(267668), ConstantTable.ReadInt32(267672) <> 0)
-        If bCheck Then ProtectedSelfHolder040.Invoke(txtAddress4, Holder045.Invoke(frm.txtAddress))
-        ProtectedSelfHolder040.Invoke(txtCustomerTaxId, DayHolder.Call("", Holder045.Invoke(frm.txtTaxNo)))
-        ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(frm.txtPhone)))
+        bCheck = SlotHolder078.Call(PloverHolder.Invoke(frm._addressTextBox), ConstantTable.ReadInt32(267668), ConstantTable.ReadInt32(267672) <> 0)
+        If bCheck Then ProtectedSelfHolder040.Invoke(txtAddress4, Holder045.Invoke(frm._addressTextBox))
+        ProtectedSelfHolder040.Invoke(txtCustomerTaxId, DayHolder.Call("", Holder045.Invoke(frm._customerTaxIdTextBox)))
+        ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(frm._telephoneTextBox)))
         ' CType to DateFormat does not validate the table value, so an integer outside the
         ' enum is passed on to the formatting call as it is.
-        ProtectedSelfHolder040.Invoke(txtDocDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frm.dtpDocDate)))), CType(ConstantTable.ReadInt32(267676), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frm.dtpDueDate), CType(ConstantTable.ReadInt32(267680), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtRemark, DayHolder.Call("", Holder045.Invoke(frm.txtRemark)))
+        ProtectedSelfHolder040.Invoke(txtDocDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frm._dateInvoicePicker)))), CType(ConstantTable.ReadInt32(267676), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frm._dateDuePicker), CType(ConstantTable.ReadInt32(267680), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtRemark, DayHolder.Call("", Holder045.Invoke(frm._remarkTextBox)))
 
         ' Both branches set visibility from table values, so every print sets this box
         ' explicitly.
-        bCheck = BoolConverter.Invoke(frm.chkShowCopyName)
+        bCheck = BoolConverter.Invoke(frm.chkShowNameCopy)
         If bCheck Then
             Holder009.Invoke(txtCustomerNameCopy, ConstantTable.ReadInt32(267684) <> 0)
         Else
             Holder009.Invoke(txtCustomerNameCopy, ConstantTable.ReadInt32(267688) <> 0)
         End If
 
-        bCheck = BoolConverter.Invoke(frm.chkShowDocDate)
+        bCheck = BoolConverter.Invoke(frm._dateInvoiceCheckBox)
         If bCheck Then
             Holder009.Invoke(txtDocDate, ConstantTable.ReadInt32(267692) <> 0)
             Holder009.Invoke(lblDocDate, ConstantTable.ReadInt32(267696) <> 0)
@@ -310,7 +310,7 @@ Partial Public Class arReceiptTaxA407
             Holder009.Invoke(lblDocDate, ConstantTable.ReadInt32(267704) <> 0)
         End If
 
-        bCheck = BoolConverter.Invoke(frm.chkShowDueDate)
+        bCheck = BoolConverter.Invoke(frm._dateDueCheckBox)
         If bCheck Then
             Holder009.Invoke(txtDueDate, ConstantTable.ReadInt32(267708) <> 0)
             Holder009.Invoke(lblDueDate, ConstantTable.ReadInt32(267712) <> 0)

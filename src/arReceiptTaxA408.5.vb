@@ -115,7 +115,7 @@ Partial Public Class arReceiptTaxA408
 
         ' txtHeaderRecTax goes through Holder009 only when the txtCode test passes. There is no
         ' else branch, so a failed test leaves it as it was.
-        blnCondition = SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCode), "", ConstantTable.ReadInt32(270476) <> 0) = ConstantTable.ReadInt32(270480)
+        blnCondition = SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerIdTextBox), "", ConstantTable.ReadInt32(270476) <> 0) = ConstantTable.ReadInt32(270480)
         If blnCondition Then Holder009.Invoke(txtHeaderRecTax, ConstantTable.ReadInt32(270484) <> 0)
 
         ' txtVatLabel wins when both the _reportFlags test and its own SlotHolder106 test pass.
@@ -316,37 +316,37 @@ Partial Public Class arReceiptTaxA408
 
         ' All customer fields below read from this one form reference.
         frm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtName, SelfHolder042.Execute(Holder045.Invoke(frm.txtName)))
+        ProtectedSelfHolder040.Invoke(txtName, SelfHolder042.Execute(Holder045.Invoke(frm._customerNameTextBox)))
         ' lblName gets the same name text as txtName, through ClosingHolder instead of
         ' ProtectedSelfHolder040.
-        ClosingHolder.Invoke(lblName, SelfHolder042.Execute(Holder045.Invoke(frm.txtName)))
-        ProtectedSelfHolder040.Invoke(txtCode, SelfHolder042.Execute(Holder045.Invoke(frm.txtCode)))
+        ClosingHolder.Invoke(lblName, SelfHolder042.Execute(Holder045.Invoke(frm._customerNameTextBox)))
+        ProtectedSelfHolder040.Invoke(txtCode, SelfHolder042.Execute(Holder045.Invoke(frm._customerIdTextBox)))
         ' When the SlotHolder078 test fails, txtTitle is cleared explicitly, so a title from an
         ' earlier document cannot carry over.
-        blnFlag = SlotHolder078.Execute(PloverHolder.Invoke(frm.txtTitle), ConstantTable.ReadInt32(270976), ConstantTable.ReadInt32(270980) <> 0)
+        blnFlag = SlotHolder078.Execute(PloverHolder.Invoke(frm._headerInvoiceTextBox), ConstantTable.ReadInt32(270976), ConstantTable.ReadInt32(270980) <> 0)
         If blnFlag Then
-            ProtectedSelfHolder040.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(frm.txtTitle)))
+            ProtectedSelfHolder040.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(frm._headerInvoiceTextBox)))
         Else
             ProtectedSelfHolder040.Invoke(txtTitle, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtCity, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(frm.txtCity))))
-        ProtectedSelfHolder040.Invoke(txtArea, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(frm.txtArea))))
-        ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Execute("", Holder045.Invoke(frm.txtTaxId)))
+        ProtectedSelfHolder040.Invoke(txtCity, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(frm._customerProvinceTextBox))))
+        ProtectedSelfHolder040.Invoke(txtArea, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(frm._customerAmphurTextBox))))
+        ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Execute("", Holder045.Invoke(frm._customerTaxIdTextBox)))
         ' txtCustomerAddress depends on a test of txtCity, not of txtAddress. It has no else, so
         ' when the test fails it keeps its previous text.
-        blnFlag = SlotHolder078.Execute(PloverHolder.Invoke(frm.txtCity), ConstantTable.ReadInt32(270984), ConstantTable.ReadInt32(270988) <> 0)
-        If blnFlag Then ProtectedSelfHolder040.Invoke(txtCustomerAddress, Holder045.Invoke(frm.txtAddress))
+        blnFlag = SlotHolder078.Execute(PloverHolder.Invoke(frm._customerProvinceTextBox), ConstantTable.ReadInt32(270984), ConstantTable.ReadInt32(270988) <> 0)
+        If blnFlag Then ProtectedSelfHolder040.Invoke(txtCustomerAddress, Holder045.Invoke(frm._addressTextBox))
         ProtectedSelfHolder040.Invoke(txtProfession, DayHolder.Execute("", Holder045.Invoke(frm.txtProfession)))
         ProtectedSelfHolder040.Invoke(txtTaxOffice, DayHolder.Execute("", Holder045.Invoke(frm.txtTaxOffice)))
         ' The date is converted through several steps before formatting with the ConstantTable
         ' value 270992. The time at 272 is formatted directly with its own value.
-        ProtectedSelfHolder040.Invoke(txtDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDate)))), ConstantTable.ReadInt32(270992))))
+        ProtectedSelfHolder040.Invoke(txtDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm._dateInvoicePicker)))), ConstantTable.ReadInt32(270992))))
         ProtectedSelfHolder040.Invoke(txtTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpTime), ConstantTable.ReadInt32(270996))))
-        ProtectedSelfHolder040.Invoke(txtNumber, DayHolder.Execute("", Holder045.Invoke(frm.txtNumber)))
+        ProtectedSelfHolder040.Invoke(txtNumber, DayHolder.Execute("", Holder045.Invoke(frm._invoiceIdTextBox)))
 
         ' The name text is already set above whatever this box says. This block only passes one of
         ' two ConstantTable flags to Holder009.
-        blnFlag = BoolConverter.Invoke(frm.chkShowName)
+        blnFlag = BoolConverter.Invoke(frm.chkShowCustomer)
         If blnFlag Then
             Holder009.Invoke(lblName, ConstantTable.ReadInt32(271000) <> 0)
         Else
@@ -355,7 +355,7 @@ Partial Public Class arReceiptTaxA408
 
         ' txtDate and lblDate always get the flags from the same branch, so the value and its
         ' label change together.
-        blnFlag = BoolConverter.Invoke(frm.chkShowDate)
+        blnFlag = BoolConverter.Invoke(frm._dateInvoiceCheckBox)
         If blnFlag Then
             Holder009.Invoke(txtDate, ConstantTable.ReadInt32(271008) <> 0)
             Holder009.Invoke(lblDate, ConstantTable.ReadInt32(271012) <> 0)

@@ -15,13 +15,13 @@ Partial Public Class arReceiptTaxA409
         Dim invoiceForm As frmInvoiceDetail
         ' The checkbox is turned into 1 or 0 and compared with a stored number. The result
         ' picks which of the two title tables below applies.
-        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkAlternateTitle), 1, 0) = ResourceReader.ReadInt32(273816))
+        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(273816))
         If condition Then
             ' VB Select Case never falls through. A Case with no body (Case 3 here) leaves
             ' lblTitle unchanged, and so does any value with no Case at all. The offset comes
             ' from a different stored number than the one at 38, so the same Case number may
             ' stand for a different document type in each branch.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273820)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(273820)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
@@ -44,7 +44,7 @@ Partial Public Class arReceiptTaxA409
             ' In this branch most types print the text typed in txtDocumentType rather than a
             ' fixed string. Only 0, 1 and 6 use fixed strings. Case 2 has no body, so it
             ' leaves lblTitle unchanged.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273824)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(273824)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
@@ -75,12 +75,12 @@ Partial Public Class arReceiptTaxA409
         ' VB And does not short-circuit, so the header text test runs even when
         ' _maxRowsPerPage does not match. txtHeaderB is only tried when this whole condition
         ' fails. If neither passes, lblSubtitle keeps its earlier text.
-        condition = (_maxRowsPerPage = ResourceReader.ReadInt32(273840)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderA)), "", ResourceReader.ReadInt32(273844) <> 0) = ResourceReader.ReadInt32(273848), 1, 0) = ResourceReader.ReadInt32(273852))
+        condition = (_maxRowsPerPage = ResourceReader.ReadInt32(273840)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(273844) <> 0) = ResourceReader.ReadInt32(273848), 1, 0) = ResourceReader.ReadInt32(273852))
         If condition Then
-            TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderA))
+            TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
         Else
-            condition = (If(_maxRowsPerPage = ResourceReader.ReadInt32(273856), 1, 0) = ResourceReader.ReadInt32(273860)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderB)), "", ResourceReader.ReadInt32(273864) <> 0) = ResourceReader.ReadInt32(273868), 1, 0) = ResourceReader.ReadInt32(273872))
-            If condition Then TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtHeaderB))
+            condition = (If(_maxRowsPerPage = ResourceReader.ReadInt32(273856), 1, 0) = ResourceReader.ReadInt32(273860)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(273864) <> 0) = ResourceReader.ReadInt32(273868), 1, 0) = ResourceReader.ReadInt32(273872))
+            If condition Then TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
         End If
 
         ' The logo path is built from DatabaseModule.MessageText and LogoFile. The same path
@@ -90,7 +90,7 @@ Partial Public Class arReceiptTaxA409
         If condition Then
             ' chkShowLogo only matters when the LogoFile path passes the test at 72. Otherwise
             ' the fallback image at 295691 is tried.
-            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If flag Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(273876) <> 0)
@@ -260,32 +260,32 @@ Partial Public Class arReceiptTaxA409
 
         ' Later fields are read through this local reference to the same form.
         invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtNumber)))
+        ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
         ' The barcode and txtNumber take the same source text, so the printed number and the
         ' barcode match.
-        ClosingHolder.Invoke(bcNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtNumber)))
+        ClosingHolder.Invoke(bcNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
         ProtectedSelfHolder040.Invoke(txtSeries, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtSeriesCode)))
         ' The customer text is printed only when the cboCustomer test passes. Otherwise an
         ' empty string is written, so no earlier value remains.
-        flag = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.cboCustomer), ResourceReader.ReadInt32(274328), ResourceReader.ReadInt32(274332) <> 0)
+        flag = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm._cmbCustomer), ResourceReader.ReadInt32(274328), ResourceReader.ReadInt32(274332) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Invoke(txtCustomer, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.cboCustomer)))
+            ProtectedSelfHolder040.Invoke(txtCustomer, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._cmbCustomer)))
         Else
             ProtectedSelfHolder040.Invoke(txtCustomer, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtPaymentMethod, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtPaymentMethod))))
+        ProtectedSelfHolder040.Invoke(txtPaymentMethod, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm._payMethodComboBox))))
         ProtectedSelfHolder040.Invoke(txtPurpose, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtPurpose))))
-        ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtNotes)))
-        flag = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.txtPaymentMethod), ResourceReader.ReadInt32(274336), ResourceReader.ReadInt32(274340) <> 0)
+        ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", Holder045.Invoke(invoiceForm._remarkTextBox)))
+        flag = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm._payMethodComboBox), ResourceReader.ReadInt32(274336), ResourceReader.ReadInt32(274340) <> 0)
         ' txtPaymentDetails is assigned only when the payment test passes. Otherwise it keeps
         ' whatever value it already had.
-        If flag Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(invoiceForm.txtDetails))
+        If flag Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(invoiceForm.txtPaymentDetails))
         ProtectedSelfHolder040.Invoke(txtLoading, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtLoadingPlace)))
         ProtectedSelfHolder040.Invoke(txtDelivery, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtDestination)))
         ' The issue time goes through several conversions before formatting. The DateFormat
         ' value is a stored number cast to the VB DateFormat enumeration, so it must be a
         ' member of that enumeration.
-        ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(invoiceForm.dtpIssueTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(invoiceForm.dtpTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
         ' The delivery date is formatted directly, without the extra conversions used for the
         ' issue time.
         ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(274348), DateFormat))))
@@ -293,7 +293,7 @@ Partial Public Class arReceiptTaxA409
 
         ' The barcode always receives the number at 220. This flag only picks which stored
         ' value is passed to Holder009 for it.
-        flag = BoolConverter.Invoke(invoiceForm.chkShowBarcode)
+        flag = BoolConverter.Invoke(invoiceForm._printBarcodeCheckBox)
         If flag Then
             Holder009.Invoke(bcNumber, ResourceReader.ReadInt32(274352) <> 0)
         Else
@@ -302,7 +302,7 @@ Partial Public Class arReceiptTaxA409
 
         ' The value and its label are always set as a pair, so they cannot get out of step
         ' with each other.
-        flag = BoolConverter.Invoke(invoiceForm.chkShowIssueTime)
+        flag = BoolConverter.Invoke(invoiceForm.chkShowTime)
         If flag Then
             Holder009.Invoke(txtIssueTime, ResourceReader.ReadInt32(274360) <> 0)
             Holder009.Invoke(lblIssueTime, ResourceReader.ReadInt32(274364) <> 0)

@@ -73,9 +73,9 @@ Partial Public Class arReceiptTaxA410
         ' The customer line comes from txtCustomerName for one report key and from
         ' txtTradeName for the other. If the name for the active key fails its check,
         ' txtCustomerName is left as it was.
-        condition = _reportKey = ResourceReader.ReadInt32(277348) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName)), "", ResourceReader.ReadInt32(277352) <> 0) = ResourceReader.ReadInt32(277356), 1, 0) = ResourceReader.ReadInt32(277360)
+        condition = _reportKey = ResourceReader.ReadInt32(277348) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox)), "", ResourceReader.ReadInt32(277352) <> 0) = ResourceReader.ReadInt32(277356), 1, 0) = ResourceReader.ReadInt32(277360)
         If condition Then
-            TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerName))
+            TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox))
         Else
             condition = If(_reportKey = ResourceReader.ReadInt32(277364), 1, 0) = ResourceReader.ReadInt32(277368) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTradeName)), "", ResourceReader.ReadInt32(277372) <> 0) = ResourceReader.ReadInt32(277376), 1, 0) = ResourceReader.ReadInt32(277380)
             If condition Then TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTradeName))
@@ -87,7 +87,7 @@ Partial Public Class arReceiptTaxA410
         condition = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile))
         Dim check As Boolean
         If condition Then
-            check = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
+            check = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If check Then
                 ' Only this branch calls AssetHolder2 and skips the InstanceHolder126 calls
                 ' further down. The name, address, data and tax id boxes therefore keep their
@@ -264,22 +264,22 @@ Partial Public Class arReceiptTaxA410
         ' Every field below reads from this one form reference, so all of the values come from
         ' the same screen object.
         invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtNumber)))
+        ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
         ' barNumber receives the same number text as txtNumber. Its visibility is set later,
         ' from chkShowNumber.
-        ClosingHolder.Invoke(barNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtNumber)))
+        ClosingHolder.Invoke(barNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
         ProtectedSelfHolder040.Invoke(txtRectifiedNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtRectified)))
         ' When the payment-method check fails, the field is cleared explicitly so that no
         ' earlier text survives.
-        check = SlotHolder078.Apply(PloverHolder.Invoke(invoiceForm.cboPaymentMethod), ResourceReader.ReadInt32(277836), ResourceReader.ReadInt32(277840) <> 0)
+        check = SlotHolder078.Apply(PloverHolder.Invoke(invoiceForm._payMethodComboBox), ResourceReader.ReadInt32(277836), ResourceReader.ReadInt32(277840) <> 0)
         If check Then
-            ProtectedSelfHolder040.Invoke(txtPaymentMethod, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.cboPaymentMethod)))
+            ProtectedSelfHolder040.Invoke(txtPaymentMethod, SelfHolder042.Apply(Holder045.Invoke(invoiceForm._payMethodComboBox)))
         Else
             ProtectedSelfHolder040.Invoke(txtPaymentMethod, "")
         End If
         ProtectedSelfHolder040.Invoke(txtConcept, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtConcept))))
-        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtAmount))))
-        ProtectedSelfHolder040.Invoke(txtAmountText, DayHolder.Apply("", Holder045.Invoke(invoiceForm.lblAmountText)))
+        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(invoiceForm._grandTotalTextBox))))
+        ProtectedSelfHolder040.Invoke(txtAmountText, DayHolder.Apply("", Holder045.Invoke(invoiceForm.txtAmountInWords)))
         ' txtConceptDetail is only written when the concept check passes, and it is not
         ' cleared otherwise.
         check = SlotHolder078.Apply(PloverHolder.Invoke(invoiceForm.txtConcept), ResourceReader.ReadInt32(277844), ResourceReader.ReadInt32(277848) <> 0)
@@ -288,11 +288,11 @@ Partial Public Class arReceiptTaxA410
         ProtectedSelfHolder040.Invoke(txtPayerId, DayHolder.Apply("", Holder045.Invoke(invoiceForm.txtPayerId)))
         ' The due date passes through more steps than the issue date before InstanceHolder093
         ' is applied. Each date takes its own stored value as the last argument.
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoiceForm.dtDueDate)))), ResourceReader.ReadInt32(277852))))
-        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(invoiceForm.dtIssueDate), ResourceReader.ReadInt32(277856))))
-        ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Apply("", Holder045.Invoke(invoiceForm.txtNotes)))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoiceForm._dateDuePicker)))), ResourceReader.ReadInt32(277852))))
+        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(invoiceForm._dateInvoicePicker), ResourceReader.ReadInt32(277856))))
+        ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Apply("", Holder045.Invoke(invoiceForm._remarkTextBox)))
 
-        check = BoolConverter.Invoke(invoiceForm.chkShowNumber)
+        check = BoolConverter.Invoke(invoiceForm._showIdCheckBox)
         If check Then
             Holder009.Invoke(barNumber, ResourceReader.ReadInt32(277860) <> 0)
         Else
@@ -301,7 +301,7 @@ Partial Public Class arReceiptTaxA410
 
         ' The date value and its label are switched together so that they always share the
         ' same visibility.
-        check = BoolConverter.Invoke(invoiceForm.chkShowDueDate)
+        check = BoolConverter.Invoke(invoiceForm._dateDueCheckBox)
         If check Then
             Holder009.Invoke(txtDueDate, ResourceReader.ReadInt32(277868) <> 0)
             Holder009.Invoke(lblDueDate, ResourceReader.ReadInt32(277872) <> 0)
@@ -310,7 +310,7 @@ Partial Public Class arReceiptTaxA410
             Holder009.Invoke(lblDueDate, ResourceReader.ReadInt32(277880) <> 0)
         End If
 
-        check = BoolConverter.Invoke(invoiceForm.chkShowIssueDate)
+        check = BoolConverter.Invoke(invoiceForm._dateInvoiceCheckBox)
         If check Then
             Holder009.Invoke(txtIssueDate, ResourceReader.ReadInt32(277884) <> 0)
             Holder009.Invoke(lblIssueDate, ResourceReader.ReadInt32(277888) <> 0)
