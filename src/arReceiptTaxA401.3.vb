@@ -59,7 +59,7 @@ Partial Public Class arReceiptTaxA401
         TextBox22.Text = ""
         txtUnit.Text = ""
         TextBox23.Text = StringTable2.GetString(232)
-        lblCustomerName.Text = frmInvoiceDetail._cmbCustomer.Text.Trim()
+        lblCustomerName.Text = frmInvoiceDetail.CustomerComboBox.Text.Trim()
     End Sub
 
     ''' <summary>

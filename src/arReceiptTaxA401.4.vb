@@ -122,7 +122,7 @@ Partial Public Class arReceiptTaxA401
 
         txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)
 
-        cboMode = frmInvoiceDetail._modeComboBox
+        cboMode = frmInvoiceDetail._printFormatComboBox
         ' The index is shifted by a resource offset. Only results 0 to 2 use the first set of
         ' visibilities; any other result takes Case Else.
         Select Case cboMode.SelectedIndex - ResourceReader.ReadInt32(244752)

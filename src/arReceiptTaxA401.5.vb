@@ -143,12 +143,12 @@ Partial Public Class arReceiptTaxA401
 
         ' The company name gets the branch name added only when the branch test passes. Otherwise
         ' it is the company name alone.
-        If If(SlotHolder106.Call(RecordStore.Product.BranchName, "", ResourceReader.ReadInt32(244916) <> 0) = ResourceReader.ReadInt32(244920), 1, 0) = ResourceReader.ReadInt32(244924) Then
+        If If(SlotHolder106.Call(RecordStore.Product.Branch, "", ResourceReader.ReadInt32(244916) <> 0) = ResourceReader.ReadInt32(244920), 1, 0) = ResourceReader.ReadInt32(244924) Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(244928))
             parts(ResourceReader.ReadInt32(244932)) = ""
             parts(ResourceReader.ReadInt32(244936)) = SelfHolder042.Call(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(244940)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(244944)) = RecordStore.Product.BranchName
+            parts(ResourceReader.ReadInt32(244944)) = RecordStore.Product.Branch
             parts(ResourceReader.ReadInt32(244948)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Call(parts))
         Else
@@ -197,16 +197,16 @@ Partial Public Class arReceiptTaxA401
         If If(RecordStore.Product.IsHeadOffice, 1, 0) = ResourceReader.ReadInt32(245148) Then
             ' District is compared with a fixed string from the string table. That comparison
             ' picks which separators go around road and district.
-            If SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.District), StringTable2.GetString(109006), ResourceReader.ReadInt32(245152) <> 0) = ResourceReader.ReadInt32(245156) Then
+            If SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.Area), StringTable2.GetString(109006), ResourceReader.ReadInt32(245152) <> 0) = ResourceReader.ReadInt32(245156) Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(245160))
                 parts(ResourceReader.ReadInt32(245164)) = ""
                 parts(ResourceReader.ReadInt32(245168)) = RecordStore.Product.HouseNo
                 parts(ResourceReader.ReadInt32(245172)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(245176)) = SelfHolder042.Call(RecordStore.Product.Road)
+                parts(ResourceReader.ReadInt32(245176)) = SelfHolder042.Call(RecordStore.Product.Street)
                 parts(ResourceReader.ReadInt32(245180)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(245184)) = SelfHolder042.Call(RecordStore.Product.District)
+                parts(ResourceReader.ReadInt32(245184)) = SelfHolder042.Call(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(245188)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(245192)) = SelfHolder042.Call(RecordStore.Product.Province)
+                parts(ResourceReader.ReadInt32(245192)) = SelfHolder042.Call(RecordStore.Product.Provincia)
                 parts(ResourceReader.ReadInt32(245196)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(245200)) = contactText
                 ProtectedSelfHolder040.Invoke(txtAddress, SharedHolder031.Call(parts))
@@ -215,11 +215,11 @@ Partial Public Class arReceiptTaxA401
                 parts(ResourceReader.ReadInt32(245208)) = ""
                 parts(ResourceReader.ReadInt32(245212)) = SelfHolder042.Call(RecordStore.Product.HouseNo)
                 parts(ResourceReader.ReadInt32(245216)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(245220)) = SelfHolder042.Call(RecordStore.Product.Road)
+                parts(ResourceReader.ReadInt32(245220)) = SelfHolder042.Call(RecordStore.Product.Street)
                 parts(ResourceReader.ReadInt32(245224)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(245228)) = SelfHolder042.Call(RecordStore.Product.District)
+                parts(ResourceReader.ReadInt32(245228)) = SelfHolder042.Call(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(245232)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(245236)) = SelfHolder042.Call(RecordStore.Product.Province)
+                parts(ResourceReader.ReadInt32(245236)) = SelfHolder042.Call(RecordStore.Product.Provincia)
                 parts(ResourceReader.ReadInt32(245240)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(245244)) = contactText
                 ProtectedSelfHolder040.Invoke(txtAddress, SharedHolder031.Call(parts))
@@ -229,11 +229,11 @@ Partial Public Class arReceiptTaxA401
             parts(ResourceReader.ReadInt32(245252)) = ""
             parts(ResourceReader.ReadInt32(245256)) = RecordStore.Product.HouseNo
             parts(ResourceReader.ReadInt32(245260)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(245264)) = SelfHolder042.Call(RecordStore.Product.Road)
+            parts(ResourceReader.ReadInt32(245264)) = SelfHolder042.Call(RecordStore.Product.Street)
             parts(ResourceReader.ReadInt32(245268)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(245272)) = SelfHolder042.Call(RecordStore.Product.District)
+            parts(ResourceReader.ReadInt32(245272)) = SelfHolder042.Call(RecordStore.Product.Area)
             parts(ResourceReader.ReadInt32(245276)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(245280)) = SelfHolder042.Call(RecordStore.Product.Province)
+            parts(ResourceReader.ReadInt32(245280)) = SelfHolder042.Call(RecordStore.Product.Provincia)
             parts(ResourceReader.ReadInt32(245284)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(245288)) = contactText
             ProtectedSelfHolder040.Invoke(txtAddress, SharedHolder031.Call(parts))
@@ -244,7 +244,7 @@ Partial Public Class arReceiptTaxA401
         If If(SlotHolder106.Call(RecordStore.Product.Email, "", ResourceReader.ReadInt32(245292) <> 0) = ResourceReader.ReadInt32(245296), 1, 0) = ResourceReader.ReadInt32(245300) Or If(SlotHolder106.Call(RecordStore.Product.Website, "", ResourceReader.ReadInt32(245304) <> 0) = ResourceReader.ReadInt32(245308), 1, 0) = ResourceReader.ReadInt32(245312) Then
             ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Call(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), onlineText))
         End If
-        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Call("", RecordStore.Product.TaxId))
+        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Call("", RecordStore.Product.TaxNumber))
 
         With ReportContext.ActiveDocument.InvoiceDetail
             ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(._customerNameTextBox)))

@@ -74,7 +74,7 @@ Partial Public Class arReceiptTaxA402
                 ProtectedSelfHolder040.Apply(txtRemarks, "")
             End If
 
-            If RecordStore.Defaults.ShowLogo Then
+            If RecordStore.Product.ShowLogo Then
                 ' The same combined path is checked and then loaded. If the check fails, the
                 ' picture's visibility is set without loading an image.
                 If SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)) Then
@@ -87,9 +87,9 @@ Partial Public Class arReceiptTaxA402
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(248036) <> 0)
             End If
 
-            If RecordStore.Defaults.ShowSignature Then
-                If SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.SignatureFile)) Then
-                    InstanceHolder113.Apply(picSignature, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.SignatureFile)))
+            If RecordStore.Product.ShowSignature Then
+                If SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.SignatureFile)) Then
+                    InstanceHolder113.Apply(picSignature, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.SignatureFile)))
                     Holder009.Apply(picSignature, ResourceReader.ReadInt32(248040) <> 0)
                 Else
                     Holder009.Apply(picSignature, ResourceReader.ReadInt32(248044) <> 0)
@@ -98,22 +98,22 @@ Partial Public Class arReceiptTaxA402
                 Holder009.Apply(picSignature, ResourceReader.ReadInt32(248048) <> 0)
             End If
 
-            If RecordStore.Defaults.ShowFooterNote Then
+            If RecordStore.Product.ShowFooterNote Then
                 ' The footer label gets its text and font only when this test on FooterNote
                 ' passes. Otherwise it keeps its existing content.
-                If If(SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Defaults.FooterNote), "", ResourceReader.ReadInt32(248052) <> 0) = ResourceReader.ReadInt32(248056), 1, 0) = ResourceReader.ReadInt32(248060) Then
-                    TextSetter.Apply(lblFooterNote, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Defaults.FooterNote, StringTable2.GetString(24774)))
+                If If(SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.FooterText), "", ResourceReader.ReadInt32(248052) <> 0) = ResourceReader.ReadInt32(248056), 1, 0) = ResourceReader.ReadInt32(248060) Then
+                    TextSetter.Apply(lblFooterNote, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Product.FooterText, StringTable2.GetString(24774)))
                     Holder0452.Apply(lblFooterNote, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(248064)))
                 End If
             End If
 
-            If RecordStore.Defaults.ShowHeaderNote Then
-                TextSetter.Apply(lblHeaderNote, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Defaults.HeaderNote, StringTable2.GetString(24774)))
+            If RecordStore.Product.ShowHeaderNote Then
+                TextSetter.Apply(lblHeaderNote, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Product.HeaderText2, StringTable2.GetString(24774)))
                 Holder0452.Apply(lblHeaderNote, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(248068)))
             End If
 
             ' The cashier line needs both the stored setting and the form's own checkbox.
-            If RecordStore.Defaults.ShowCashier Then
+            If RecordStore.Product.ShowCashier Then
                 If BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowCashier) Then
                     TextSetter.Apply(lblCashier, SlotHolder026.Invoke(InstanceHolder115.Apply(ReportContext.ActiveDocument.InvoiceDetail._employeeNameTextBox), StringTable2.GetString(22572)))
                     Holder0452.Apply(lblCashier, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(248072)))
@@ -132,7 +132,7 @@ Partial Public Class arReceiptTaxA402
         End If
         ' Set after the branches, so the company name cleared in the first branch is always
         ' refilled.
-        ProtectedSelfHolder040.Apply(txtCompanyName, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Defaults.CompanyTitle)))
+        ProtectedSelfHolder040.Apply(txtCompanyName, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Product.CompanyName)))
 
         currencyBox = ReportContext.ActiveDocument.InvoiceDetail.CurrencyComboBox
         ' The currency index is shifted by a stored offset. Results 0 to 2 share one visibility

@@ -40,17 +40,6 @@ Partial Class arReceiptTaxA402
     Friend WithEvents txtTaxableAmount_Text As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTaxAmount_Text As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTotalAmount_Text As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents lblFooterNote As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblHeaderNote As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblCashier As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblDocumentTitle As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents lblCurrencyCaption As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtCurrencyTotal As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents lblExchangeRate As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtExchangeRate As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents lblForeignTotal As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtForeignTotal As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtInvoiceNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTotal As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtNet As DataDynamics.ActiveReports.TextBox
@@ -58,10 +47,23 @@ Partial Class arReceiptTaxA402
     Friend WithEvents txtDeduction As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPaid As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtRemarks As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblCustomer As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtWithholdingAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtAmountPaid As DataDynamics.ActiveReports.TextBox
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents picSignature As DataDynamics.ActiveReports.Picture
+    Friend WithEvents lblFooterNote As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblHeaderNote As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblCashier As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDocumentTitle As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblCurrencyCaption As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtCurrencyTotal As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblExchangeRate As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtExchangeRate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblForeignTotal As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtForeignTotal As DataDynamics.ActiveReports.TextBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -100,17 +102,6 @@ Partial Class arReceiptTaxA402
         Me.txtPrinterName = New DataDynamics.ActiveReports.TextBox()
         Me.txtPaperSource = New DataDynamics.ActiveReports.TextBox()
         Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
-        Me.lblFooterNote = New DataDynamics.ActiveReports.Label()
-        Me.lblHeaderNote = New DataDynamics.ActiveReports.Label()
-        Me.lblCashier = New DataDynamics.ActiveReports.Label()
-        Me.lblDocumentTitle = New DataDynamics.ActiveReports.Label()
-        Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
-        Me.lblCurrencyCaption = New DataDynamics.ActiveReports.Label()
-        Me.txtCurrencyTotal = New DataDynamics.ActiveReports.TextBox()
-        Me.lblExchangeRate = New DataDynamics.ActiveReports.Label()
-        Me.txtExchangeRate = New DataDynamics.ActiveReports.TextBox()
-        Me.lblForeignTotal = New DataDynamics.ActiveReports.Label()
-        Me.txtForeignTotal = New DataDynamics.ActiveReports.TextBox()
         Me.txtInvoiceNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtTotal = New DataDynamics.ActiveReports.TextBox()
         Me.txtNet = New DataDynamics.ActiveReports.TextBox()
@@ -118,10 +109,23 @@ Partial Class arReceiptTaxA402
         Me.txtDeduction = New DataDynamics.ActiveReports.TextBox()
         Me.txtPaid = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmountInWords = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
         Me.txtRemarks = New DataDynamics.ActiveReports.TextBox()
         Me.lblCustomer = New DataDynamics.ActiveReports.Label()
+        Me.txtWithholdingAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtAmountPaid = New DataDynamics.ActiveReports.TextBox()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
         Me.picSignature = New DataDynamics.ActiveReports.Picture()
+        Me.lblFooterNote = New DataDynamics.ActiveReports.Label()
+        Me.lblHeaderNote = New DataDynamics.ActiveReports.Label()
+        Me.lblCashier = New DataDynamics.ActiveReports.Label()
+        Me.lblDocumentTitle = New DataDynamics.ActiveReports.Label()
+        Me.lblCurrencyCaption = New DataDynamics.ActiveReports.Label()
+        Me.txtCurrencyTotal = New DataDynamics.ActiveReports.TextBox()
+        Me.lblExchangeRate = New DataDynamics.ActiveReports.Label()
+        Me.txtExchangeRate = New DataDynamics.ActiveReports.TextBox()
+        Me.lblForeignTotal = New DataDynamics.ActiveReports.Label()
+        Me.txtForeignTotal = New DataDynamics.ActiveReports.TextBox()
         Me.txtNumber_Text = New DataDynamics.ActiveReports.TextBox()
         Me.depositor_Text = New DataDynamics.ActiveReports.TextBox()
         Me.txtDeductionAmount_Text = New DataDynamics.ActiveReports.TextBox()
@@ -132,8 +136,8 @@ Partial Class arReceiptTaxA402
         '
         'PageHeader1
         '
-        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28, Me.TextBox29, Me.txtPrinterName, Me.txtPaperSource, Me.txtDiscount, Me.lblFooterNote, Me.lblHeaderNote, Me.lblCashier, Me.lblDocumentTitle, Me.txtCompanyName, Me.lblCurrencyCaption, Me.txtCurrencyTotal, Me.lblExchangeRate, Me.txtExchangeRate, Me.lblForeignTotal, Me.txtForeignTotal, Me.txtInvoiceNumber, Me.txtTotal, Me.txtNet, Me.txtRounding, Me.txtDeduction, Me.txtPaid, Me.txtAmountInWords, Me.txtRemarks, Me.lblCustomer, Me.picLogo, Me.picSignature})
-        Me.PageHeader1.Height = 3.96!
+        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28, Me.TextBox29, Me.txtPrinterName, Me.txtPaperSource, Me.txtDiscount, Me.txtInvoiceNumber, Me.txtTotal, Me.txtNet, Me.txtRounding, Me.txtDeduction, Me.txtPaid, Me.txtAmountInWords, Me.txtCompanyName, Me.txtRemarks, Me.lblCustomer, Me.txtWithholdingAmount, Me.txtAmountPaid, Me.picLogo, Me.picSignature, Me.lblFooterNote, Me.lblHeaderNote, Me.lblCashier, Me.lblDocumentTitle, Me.lblCurrencyCaption, Me.txtCurrencyTotal, Me.lblExchangeRate, Me.txtExchangeRate, Me.lblForeignTotal, Me.txtForeignTotal})
+        Me.PageHeader1.Height = 4.18!
         Me.PageHeader1.Name = "PageHeader1"
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Left = 0.00!
@@ -295,116 +299,126 @@ Partial Class arReceiptTaxA402
         Me.txtDiscount.Top = 2.20!
         Me.txtDiscount.Width = 2.40!
         Me.txtDiscount.Height = 0.2!
-        Me.lblFooterNote.Name = "lblFooterNote"
-        Me.lblFooterNote.Left = 5.00!
-        Me.lblFooterNote.Top = 2.20!
-        Me.lblFooterNote.Width = 2.40!
-        Me.lblFooterNote.Height = 0.2!
-        Me.lblHeaderNote.Name = "lblHeaderNote"
-        Me.lblHeaderNote.Left = 0.00!
-        Me.lblHeaderNote.Top = 2.42!
-        Me.lblHeaderNote.Width = 2.40!
-        Me.lblHeaderNote.Height = 0.2!
-        Me.lblCashier.Name = "lblCashier"
-        Me.lblCashier.Left = 2.50!
-        Me.lblCashier.Top = 2.42!
-        Me.lblCashier.Width = 2.40!
-        Me.lblCashier.Height = 0.2!
-        Me.lblDocumentTitle.Name = "lblDocumentTitle"
-        Me.lblDocumentTitle.Left = 5.00!
-        Me.lblDocumentTitle.Top = 2.42!
-        Me.lblDocumentTitle.Width = 2.40!
-        Me.lblDocumentTitle.Height = 0.2!
-        Me.txtCompanyName.Name = "txtCompanyName"
-        Me.txtCompanyName.Left = 0.00!
-        Me.txtCompanyName.Top = 2.64!
-        Me.txtCompanyName.Width = 2.40!
-        Me.txtCompanyName.Height = 0.2!
-        Me.lblCurrencyCaption.Name = "lblCurrencyCaption"
-        Me.lblCurrencyCaption.Left = 2.50!
-        Me.lblCurrencyCaption.Top = 2.64!
-        Me.lblCurrencyCaption.Width = 2.40!
-        Me.lblCurrencyCaption.Height = 0.2!
-        Me.txtCurrencyTotal.Name = "txtCurrencyTotal"
-        Me.txtCurrencyTotal.Left = 5.00!
-        Me.txtCurrencyTotal.Top = 2.64!
-        Me.txtCurrencyTotal.Width = 2.40!
-        Me.txtCurrencyTotal.Height = 0.2!
-        Me.lblExchangeRate.Name = "lblExchangeRate"
-        Me.lblExchangeRate.Left = 0.00!
-        Me.lblExchangeRate.Top = 2.86!
-        Me.lblExchangeRate.Width = 2.40!
-        Me.lblExchangeRate.Height = 0.2!
-        Me.txtExchangeRate.Name = "txtExchangeRate"
-        Me.txtExchangeRate.Left = 2.50!
-        Me.txtExchangeRate.Top = 2.86!
-        Me.txtExchangeRate.Width = 2.40!
-        Me.txtExchangeRate.Height = 0.2!
-        Me.lblForeignTotal.Name = "lblForeignTotal"
-        Me.lblForeignTotal.Left = 5.00!
-        Me.lblForeignTotal.Top = 2.86!
-        Me.lblForeignTotal.Width = 2.40!
-        Me.lblForeignTotal.Height = 0.2!
-        Me.txtForeignTotal.Name = "txtForeignTotal"
-        Me.txtForeignTotal.Left = 0.00!
-        Me.txtForeignTotal.Top = 3.08!
-        Me.txtForeignTotal.Width = 2.40!
-        Me.txtForeignTotal.Height = 0.2!
         Me.txtInvoiceNumber.Name = "txtInvoiceNumber"
-        Me.txtInvoiceNumber.Left = 2.50!
-        Me.txtInvoiceNumber.Top = 3.08!
+        Me.txtInvoiceNumber.Left = 5.00!
+        Me.txtInvoiceNumber.Top = 2.20!
         Me.txtInvoiceNumber.Width = 2.40!
         Me.txtInvoiceNumber.Height = 0.2!
         Me.txtTotal.Name = "txtTotal"
-        Me.txtTotal.Left = 5.00!
-        Me.txtTotal.Top = 3.08!
+        Me.txtTotal.Left = 0.00!
+        Me.txtTotal.Top = 2.42!
         Me.txtTotal.Width = 2.40!
         Me.txtTotal.Height = 0.2!
         Me.txtNet.Name = "txtNet"
-        Me.txtNet.Left = 0.00!
-        Me.txtNet.Top = 3.30!
+        Me.txtNet.Left = 2.50!
+        Me.txtNet.Top = 2.42!
         Me.txtNet.Width = 2.40!
         Me.txtNet.Height = 0.2!
         Me.txtRounding.Name = "txtRounding"
-        Me.txtRounding.Left = 2.50!
-        Me.txtRounding.Top = 3.30!
+        Me.txtRounding.Left = 5.00!
+        Me.txtRounding.Top = 2.42!
         Me.txtRounding.Width = 2.40!
         Me.txtRounding.Height = 0.2!
         Me.txtDeduction.Name = "txtDeduction"
-        Me.txtDeduction.Left = 5.00!
-        Me.txtDeduction.Top = 3.30!
+        Me.txtDeduction.Left = 0.00!
+        Me.txtDeduction.Top = 2.64!
         Me.txtDeduction.Width = 2.40!
         Me.txtDeduction.Height = 0.2!
         Me.txtPaid.Name = "txtPaid"
-        Me.txtPaid.Left = 0.00!
-        Me.txtPaid.Top = 3.52!
+        Me.txtPaid.Left = 2.50!
+        Me.txtPaid.Top = 2.64!
         Me.txtPaid.Width = 2.40!
         Me.txtPaid.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 2.50!
-        Me.txtAmountInWords.Top = 3.52!
+        Me.txtAmountInWords.Left = 5.00!
+        Me.txtAmountInWords.Top = 2.64!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
+        Me.txtCompanyName.Name = "txtCompanyName"
+        Me.txtCompanyName.Left = 0.00!
+        Me.txtCompanyName.Top = 2.86!
+        Me.txtCompanyName.Width = 2.40!
+        Me.txtCompanyName.Height = 0.2!
         Me.txtRemarks.Name = "txtRemarks"
-        Me.txtRemarks.Left = 5.00!
-        Me.txtRemarks.Top = 3.52!
+        Me.txtRemarks.Left = 2.50!
+        Me.txtRemarks.Top = 2.86!
         Me.txtRemarks.Width = 2.40!
         Me.txtRemarks.Height = 0.2!
         Me.lblCustomer.Name = "lblCustomer"
-        Me.lblCustomer.Left = 0.00!
-        Me.lblCustomer.Top = 3.74!
+        Me.lblCustomer.Left = 5.00!
+        Me.lblCustomer.Top = 2.86!
         Me.lblCustomer.Width = 2.40!
         Me.lblCustomer.Height = 0.2!
+        Me.txtWithholdingAmount.Name = "txtWithholdingAmount"
+        Me.txtWithholdingAmount.Left = 0.00!
+        Me.txtWithholdingAmount.Top = 3.08!
+        Me.txtWithholdingAmount.Width = 2.40!
+        Me.txtWithholdingAmount.Height = 0.2!
+        Me.txtAmountPaid.Name = "txtAmountPaid"
+        Me.txtAmountPaid.Left = 2.50!
+        Me.txtAmountPaid.Top = 3.08!
+        Me.txtAmountPaid.Width = 2.40!
+        Me.txtAmountPaid.Height = 0.2!
         Me.picLogo.Name = "picLogo"
-        Me.picLogo.Left = 2.50!
-        Me.picLogo.Top = 3.74!
+        Me.picLogo.Left = 5.00!
+        Me.picLogo.Top = 3.08!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.picSignature.Name = "picSignature"
-        Me.picSignature.Left = 5.00!
-        Me.picSignature.Top = 3.74!
+        Me.picSignature.Left = 0.00!
+        Me.picSignature.Top = 3.30!
         Me.picSignature.Width = 2.40!
         Me.picSignature.Height = 0.2!
+        Me.lblFooterNote.Name = "lblFooterNote"
+        Me.lblFooterNote.Left = 2.50!
+        Me.lblFooterNote.Top = 3.30!
+        Me.lblFooterNote.Width = 2.40!
+        Me.lblFooterNote.Height = 0.2!
+        Me.lblHeaderNote.Name = "lblHeaderNote"
+        Me.lblHeaderNote.Left = 5.00!
+        Me.lblHeaderNote.Top = 3.30!
+        Me.lblHeaderNote.Width = 2.40!
+        Me.lblHeaderNote.Height = 0.2!
+        Me.lblCashier.Name = "lblCashier"
+        Me.lblCashier.Left = 0.00!
+        Me.lblCashier.Top = 3.52!
+        Me.lblCashier.Width = 2.40!
+        Me.lblCashier.Height = 0.2!
+        Me.lblDocumentTitle.Name = "lblDocumentTitle"
+        Me.lblDocumentTitle.Left = 2.50!
+        Me.lblDocumentTitle.Top = 3.52!
+        Me.lblDocumentTitle.Width = 2.40!
+        Me.lblDocumentTitle.Height = 0.2!
+        Me.lblCurrencyCaption.Name = "lblCurrencyCaption"
+        Me.lblCurrencyCaption.Left = 5.00!
+        Me.lblCurrencyCaption.Top = 3.52!
+        Me.lblCurrencyCaption.Width = 2.40!
+        Me.lblCurrencyCaption.Height = 0.2!
+        Me.txtCurrencyTotal.Name = "txtCurrencyTotal"
+        Me.txtCurrencyTotal.Left = 0.00!
+        Me.txtCurrencyTotal.Top = 3.74!
+        Me.txtCurrencyTotal.Width = 2.40!
+        Me.txtCurrencyTotal.Height = 0.2!
+        Me.lblExchangeRate.Name = "lblExchangeRate"
+        Me.lblExchangeRate.Left = 2.50!
+        Me.lblExchangeRate.Top = 3.74!
+        Me.lblExchangeRate.Width = 2.40!
+        Me.lblExchangeRate.Height = 0.2!
+        Me.txtExchangeRate.Name = "txtExchangeRate"
+        Me.txtExchangeRate.Left = 5.00!
+        Me.txtExchangeRate.Top = 3.74!
+        Me.txtExchangeRate.Width = 2.40!
+        Me.txtExchangeRate.Height = 0.2!
+        Me.lblForeignTotal.Name = "lblForeignTotal"
+        Me.lblForeignTotal.Left = 0.00!
+        Me.lblForeignTotal.Top = 3.96!
+        Me.lblForeignTotal.Width = 2.40!
+        Me.lblForeignTotal.Height = 0.2!
+        Me.txtForeignTotal.Name = "txtForeignTotal"
+        Me.txtForeignTotal.Left = 2.50!
+        Me.txtForeignTotal.Top = 3.96!
+        Me.txtForeignTotal.Width = 2.40!
+        Me.txtForeignTotal.Height = 0.2!
         '
         'Detail1
         '

@@ -159,13 +159,13 @@ Partial Public Class arReceiptTaxA403
                 End If
             End If
 
-            blShow = RecordStore.Product.ShowTaxNumber
+            blShow = RecordStore.Product.ShowTaxId
             If blShow Then
                 lblTaxNumber.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
                 lblTaxNumber.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252300))
             End If
 
-            blShow = RecordStore.Product.ShowReceiptDate
+            blShow = RecordStore.Product.ShowDate
             If blShow Then
                 ' The printed date needs both the product setting and the form checkbox.
                 blTest = ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked
@@ -185,7 +185,7 @@ Partial Public Class arReceiptTaxA403
         End If
 
         ' The header, title, company and number fields below are filled in both branches.
-        lblHeader.Text = "" & RecordStore.Product.HeaderText
+        lblHeader.Text = "" & RecordStore.Product.HeaderText1
         intDocumentType = ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType.SelectedIndex
         blShow = intDocumentType = ResourceReader.ReadInt32(252312)
         If blShow Then
@@ -198,9 +198,9 @@ Partial Public Class arReceiptTaxA403
         txtCompanyName.Text = "" & Trim(RecordStore.Product.CompanyName)
         ' A receipt company name, when the comparison selects it, replaces the company name as
         ' issuer.
-        blShow = If(String.Compare(RecordStore.Product.ReceiptCompanyName, "", ResourceReader.ReadInt32(252316) <> 0) = ResourceReader.ReadInt32(252320), 1, 0) = ResourceReader.ReadInt32(252324)
+        blShow = If(String.Compare(RecordStore.Product.CompanyName, "", ResourceReader.ReadInt32(252316) <> 0) = ResourceReader.ReadInt32(252320), 1, 0) = ResourceReader.ReadInt32(252324)
         If blShow Then
-            txtIssuer.Text = "" & Trim(RecordStore.Product.ReceiptCompanyName)
+            txtIssuer.Text = "" & Trim(RecordStore.Product.CompanyName)
         Else
             txtIssuer.Text = "" & Trim(RecordStore.Product.CompanyName)
         End If

@@ -109,6 +109,14 @@ Partial Public Class arReceiptTaxA403
 		_pageLimit = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.LinesPerPage)
 		InitializeComponent()
 	End Sub
+	Friend WithEvents lblChequeNumber As DataDynamics.ActiveReports.Label
+	Friend WithEvents chkEspece As DataDynamics.ActiveReports.CheckBox
+	Friend WithEvents chkCBancaire As DataDynamics.ActiveReports.CheckBox
+	Friend WithEvents chkCheck As DataDynamics.ActiveReports.CheckBox
+	Friend WithEvents chkTraite As DataDynamics.ActiveReports.CheckBox
+	Friend WithEvents txtChequeDate As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtChequeNumber As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
 	Friend WithEvents txtLineNumber As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtDescription As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
@@ -151,25 +159,26 @@ Partial Public Class arReceiptTaxA403
 	Friend WithEvents txtField33 As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents lblNotice As DataDynamics.ActiveReports.Label
 	Friend WithEvents txtCaption As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
 	Friend WithEvents txtReceiptNumber As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents picStamp As DataDynamics.ActiveReports.Picture
-	Friend WithEvents lblBankAccount As DataDynamics.ActiveReports.Label
-	Friend WithEvents lblTaxNumber As DataDynamics.ActiveReports.Label
 	Friend WithEvents txtTotal As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtWithholding As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents lblDateCopy As DataDynamics.ActiveReports.Label
-	Friend WithEvents lblHeader As DataDynamics.ActiveReports.Label
 	Friend WithEvents txtNetAmount As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents lblTitle As DataDynamics.ActiveReports.Label
-	Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents txtIssuer As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents lblNumber As DataDynamics.ActiveReports.Label
 	Friend WithEvents txtStamp As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtAmountPaid As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtObservation As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtWithholdingAmount As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents lblCustomer As DataDynamics.ActiveReports.Label
+	Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
+	Friend WithEvents picStamp As DataDynamics.ActiveReports.Picture
+	Friend WithEvents lblBankAccount As DataDynamics.ActiveReports.Label
+	Friend WithEvents lblTaxNumber As DataDynamics.ActiveReports.Label
+	Friend WithEvents lblDateCopy As DataDynamics.ActiveReports.Label
+	Friend WithEvents lblHeader As DataDynamics.ActiveReports.Label
+	Friend WithEvents lblTitle As DataDynamics.ActiveReports.Label
+	Friend WithEvents txtIssuer As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents lblNumber As DataDynamics.ActiveReports.Label
 	Friend WithEvents lblNotes As DataDynamics.ActiveReports.Label
 	Friend WithEvents txtPrintText As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtCompanyInfo As DataDynamics.ActiveReports.TextBox
@@ -183,7 +192,9 @@ Partial Public Class arReceiptTaxA403
 	Friend WithEvents txtPhoneData As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtAddressInfo As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtProfessionData As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtProfession As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtTaxOfficeData As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTaxOffice As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtIssueDate As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtIssueTime As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtTotalAmount As DataDynamics.ActiveReports.TextBox
@@ -230,8 +241,8 @@ Partial Public Class arReceiptTaxA403
 		Me.txtField33 = New DataDynamics.ActiveReports.TextBox()
 		Me.lblNotice = New DataDynamics.ActiveReports.Label()
 		Me.txtCaption = New DataDynamics.ActiveReports.TextBox()
-		Me.picLogo = New DataDynamics.ActiveReports.Picture()
 		Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
+		Me.picLogo = New DataDynamics.ActiveReports.Picture()
 		Me.txtAddress = New DataDynamics.ActiveReports.TextBox()
 		Me.lblNotes = New DataDynamics.ActiveReports.Label()
 		Me.txtPrintText = New DataDynamics.ActiveReports.TextBox()
@@ -246,7 +257,9 @@ Partial Public Class arReceiptTaxA403
 		Me.txtPhoneData = New DataDynamics.ActiveReports.TextBox()
 		Me.txtAddressInfo = New DataDynamics.ActiveReports.TextBox()
 		Me.txtProfessionData = New DataDynamics.ActiveReports.TextBox()
+		Me.txtProfession = New DataDynamics.ActiveReports.TextBox()
 		Me.txtTaxOfficeData = New DataDynamics.ActiveReports.TextBox()
+		Me.txtTaxOffice = New DataDynamics.ActiveReports.TextBox()
 		Me.txtIssueDate = New DataDynamics.ActiveReports.TextBox()
 		Me.txtIssueTime = New DataDynamics.ActiveReports.TextBox()
 		Me.txtTotalAmount = New DataDynamics.ActiveReports.TextBox()
@@ -262,28 +275,37 @@ Partial Public Class arReceiptTaxA403
 		Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
 		Me.lblDate = New DataDynamics.ActiveReports.Label()
 		Me.txtBank = New DataDynamics.ActiveReports.TextBox()
+		Me.lblChequeNumber = New DataDynamics.ActiveReports.Label()
+		Me.chkEspece = New DataDynamics.ActiveReports.CheckBox()
+		Me.chkCBancaire = New DataDynamics.ActiveReports.CheckBox()
+		Me.chkCheck = New DataDynamics.ActiveReports.CheckBox()
+		Me.chkTraite = New DataDynamics.ActiveReports.CheckBox()
+		Me.txtChequeDate = New DataDynamics.ActiveReports.TextBox()
+		Me.txtChequeNumber = New DataDynamics.ActiveReports.TextBox()
+		Me.lblChequeDate = New DataDynamics.ActiveReports.Label()
 		Me.txtReceiptNumber = New DataDynamics.ActiveReports.TextBox()
-		Me.picStamp = New DataDynamics.ActiveReports.Picture()
-		Me.lblBankAccount = New DataDynamics.ActiveReports.Label()
-		Me.lblTaxNumber = New DataDynamics.ActiveReports.Label()
 		Me.txtTotal = New DataDynamics.ActiveReports.TextBox()
 		Me.txtWithholding = New DataDynamics.ActiveReports.TextBox()
-		Me.lblDateCopy = New DataDynamics.ActiveReports.Label()
-		Me.lblHeader = New DataDynamics.ActiveReports.Label()
 		Me.txtNetAmount = New DataDynamics.ActiveReports.TextBox()
-		Me.lblTitle = New DataDynamics.ActiveReports.Label()
-		Me.txtIssuer = New DataDynamics.ActiveReports.TextBox()
-		Me.lblNumber = New DataDynamics.ActiveReports.Label()
 		Me.txtStamp = New DataDynamics.ActiveReports.TextBox()
 		Me.txtAmountPaid = New DataDynamics.ActiveReports.TextBox()
 		Me.txtAmountInWords = New DataDynamics.ActiveReports.TextBox()
 		Me.txtObservation = New DataDynamics.ActiveReports.TextBox()
+		Me.txtWithholdingAmount = New DataDynamics.ActiveReports.TextBox()
 		Me.lblCustomer = New DataDynamics.ActiveReports.Label()
+		Me.picStamp = New DataDynamics.ActiveReports.Picture()
+		Me.lblBankAccount = New DataDynamics.ActiveReports.Label()
+		Me.lblTaxNumber = New DataDynamics.ActiveReports.Label()
+		Me.lblDateCopy = New DataDynamics.ActiveReports.Label()
+		Me.lblHeader = New DataDynamics.ActiveReports.Label()
+		Me.lblTitle = New DataDynamics.ActiveReports.Label()
+		Me.txtIssuer = New DataDynamics.ActiveReports.TextBox()
+		Me.lblNumber = New DataDynamics.ActiveReports.Label()
 		'
 		'PageHeader1
 		'
-		Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtField01, Me.txtField02, Me.txtField03, Me.txtField04, Me.txtField05, Me.txtField06, Me.txtField07, Me.txtField08, Me.txtField09, Me.txtField10, Me.txtField11, Me.txtField12, Me.txtField13, Me.txtField14, Me.txtField15, Me.txtField16, Me.txtField17, Me.txtField18, Me.txtField19, Me.txtField20, Me.txtField21, Me.txtField22, Me.txtField23, Me.txtField24, Me.txtField25, Me.txtField26, Me.txtField27, Me.txtField28, Me.txtField29, Me.txtField30, Me.txtField31, Me.txtField32, Me.txtField33, Me.lblNotice, Me.txtCaption, Me.picLogo, Me.txtCompanyName, Me.txtAddress, Me.lblNotes, Me.txtPrintText, Me.txtCompanyInfo, Me.txtCompanyDetails, Me.txtCompanyFooter, Me.txtCustomerName, Me.txtCustomerNameSmall, Me.txtNotesData, Me.txtTaxNumberData, Me.txtCity, Me.txtPhoneData, Me.txtAddressInfo, Me.txtProfessionData, Me.txtTaxOfficeData, Me.txtIssueDate, Me.txtIssueTime, Me.txtTotalAmount, Me.lblIssueDate, Me.lblIssueTime})
-		Me.PageHeader1.Height = 4.18!
+		Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtField01, Me.txtField02, Me.txtField03, Me.txtField04, Me.txtField05, Me.txtField06, Me.txtField07, Me.txtField08, Me.txtField09, Me.txtField10, Me.txtField11, Me.txtField12, Me.txtField13, Me.txtField14, Me.txtField15, Me.txtField16, Me.txtField17, Me.txtField18, Me.txtField19, Me.txtField20, Me.txtField21, Me.txtField22, Me.txtField23, Me.txtField24, Me.txtField25, Me.txtField26, Me.txtField27, Me.txtField28, Me.txtField29, Me.txtField30, Me.txtField31, Me.txtField32, Me.txtField33, Me.lblNotice, Me.txtCaption, Me.txtCompanyName, Me.picLogo, Me.txtAddress, Me.lblNotes, Me.txtPrintText, Me.txtCompanyInfo, Me.txtCompanyDetails, Me.txtCompanyFooter, Me.txtCustomerName, Me.txtCustomerNameSmall, Me.txtNotesData, Me.txtTaxNumberData, Me.txtCity, Me.txtPhoneData, Me.txtAddressInfo, Me.txtProfessionData, Me.txtProfession, Me.txtTaxOfficeData, Me.txtTaxOffice, Me.txtIssueDate, Me.txtIssueTime, Me.txtTotalAmount, Me.lblIssueDate, Me.lblIssueTime})
+		Me.PageHeader1.Height = 4.40!
 		Me.PageHeader1.Name = "PageHeader1"
 		Me.txtField01.Name = "txtField01"
 		Me.txtField01.Left = 0.00!
@@ -460,16 +482,16 @@ Partial Public Class arReceiptTaxA403
 		Me.txtCaption.Top = 2.42!
 		Me.txtCaption.Width = 2.40!
 		Me.txtCaption.Height = 0.2!
-		Me.picLogo.Name = "picLogo"
-		Me.picLogo.Left = 5.00!
-		Me.picLogo.Top = 2.42!
-		Me.picLogo.Width = 2.40!
-		Me.picLogo.Height = 0.2!
 		Me.txtCompanyName.Name = "txtCompanyName"
-		Me.txtCompanyName.Left = 0.00!
-		Me.txtCompanyName.Top = 2.64!
+		Me.txtCompanyName.Left = 5.00!
+		Me.txtCompanyName.Top = 2.42!
 		Me.txtCompanyName.Width = 2.40!
 		Me.txtCompanyName.Height = 0.2!
+		Me.picLogo.Name = "picLogo"
+		Me.picLogo.Left = 0.00!
+		Me.picLogo.Top = 2.64!
+		Me.picLogo.Width = 2.40!
+		Me.picLogo.Height = 0.2!
 		Me.txtAddress.Name = "txtAddress"
 		Me.txtAddress.Left = 2.50!
 		Me.txtAddress.Top = 2.64!
@@ -540,34 +562,44 @@ Partial Public Class arReceiptTaxA403
 		Me.txtProfessionData.Top = 3.52!
 		Me.txtProfessionData.Width = 2.40!
 		Me.txtProfessionData.Height = 0.2!
+		Me.txtProfession.Name = "txtProfession"
+		Me.txtProfession.Left = 0.00!
+		Me.txtProfession.Top = 3.74!
+		Me.txtProfession.Width = 2.40!
+		Me.txtProfession.Height = 0.2!
 		Me.txtTaxOfficeData.Name = "txtTaxOfficeData"
-		Me.txtTaxOfficeData.Left = 0.00!
+		Me.txtTaxOfficeData.Left = 2.50!
 		Me.txtTaxOfficeData.Top = 3.74!
 		Me.txtTaxOfficeData.Width = 2.40!
 		Me.txtTaxOfficeData.Height = 0.2!
+		Me.txtTaxOffice.Name = "txtTaxOffice"
+		Me.txtTaxOffice.Left = 5.00!
+		Me.txtTaxOffice.Top = 3.74!
+		Me.txtTaxOffice.Width = 2.40!
+		Me.txtTaxOffice.Height = 0.2!
 		Me.txtIssueDate.Name = "txtIssueDate"
-		Me.txtIssueDate.Left = 2.50!
-		Me.txtIssueDate.Top = 3.74!
+		Me.txtIssueDate.Left = 0.00!
+		Me.txtIssueDate.Top = 3.96!
 		Me.txtIssueDate.Width = 2.40!
 		Me.txtIssueDate.Height = 0.2!
 		Me.txtIssueTime.Name = "txtIssueTime"
-		Me.txtIssueTime.Left = 5.00!
-		Me.txtIssueTime.Top = 3.74!
+		Me.txtIssueTime.Left = 2.50!
+		Me.txtIssueTime.Top = 3.96!
 		Me.txtIssueTime.Width = 2.40!
 		Me.txtIssueTime.Height = 0.2!
 		Me.txtTotalAmount.Name = "txtTotalAmount"
-		Me.txtTotalAmount.Left = 0.00!
+		Me.txtTotalAmount.Left = 5.00!
 		Me.txtTotalAmount.Top = 3.96!
 		Me.txtTotalAmount.Width = 2.40!
 		Me.txtTotalAmount.Height = 0.2!
 		Me.lblIssueDate.Name = "lblIssueDate"
-		Me.lblIssueDate.Left = 2.50!
-		Me.lblIssueDate.Top = 3.96!
+		Me.lblIssueDate.Left = 0.00!
+		Me.lblIssueDate.Top = 4.18!
 		Me.lblIssueDate.Width = 2.40!
 		Me.lblIssueDate.Height = 0.2!
 		Me.lblIssueTime.Name = "lblIssueTime"
-		Me.lblIssueTime.Left = 5.00!
-		Me.lblIssueTime.Top = 3.96!
+		Me.lblIssueTime.Left = 2.50!
+		Me.lblIssueTime.Top = 4.18!
 		Me.lblIssueTime.Width = 2.40!
 		Me.lblIssueTime.Height = 0.2!
 		'
@@ -614,8 +646,8 @@ Partial Public Class arReceiptTaxA403
 		'
 		'PageFooter1
 		'
-		Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.lblDate, Me.txtBank, Me.txtReceiptNumber, Me.picStamp, Me.lblBankAccount, Me.lblTaxNumber, Me.txtTotal, Me.txtWithholding, Me.lblDateCopy, Me.lblHeader, Me.txtNetAmount, Me.lblTitle, Me.txtIssuer, Me.lblNumber, Me.txtStamp, Me.txtAmountPaid, Me.txtAmountInWords, Me.txtObservation, Me.lblCustomer})
-		Me.PageFooter1.Height = 1.54!
+		Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.lblDate, Me.txtBank, Me.lblChequeNumber, Me.chkEspece, Me.chkCBancaire, Me.chkCheck, Me.chkTraite, Me.txtChequeDate, Me.txtChequeNumber, Me.lblChequeDate, Me.txtReceiptNumber, Me.txtTotal, Me.txtWithholding, Me.txtNetAmount, Me.txtStamp, Me.txtAmountPaid, Me.txtAmountInWords, Me.txtObservation, Me.txtWithholdingAmount, Me.lblCustomer, Me.picStamp, Me.lblBankAccount, Me.lblTaxNumber, Me.lblDateCopy, Me.lblHeader, Me.lblTitle, Me.txtIssuer, Me.lblNumber})
+		Me.PageFooter1.Height = 2.20!
 		Me.PageFooter1.Name = "PageFooter1"
 		Me.txtDiscount.Name = "txtDiscount"
 		Me.txtDiscount.Left = 0.00!
@@ -632,66 +664,66 @@ Partial Public Class arReceiptTaxA403
 		Me.txtBank.Top = 0.00!
 		Me.txtBank.Width = 2.40!
 		Me.txtBank.Height = 0.2!
+		Me.lblChequeNumber.Name = "lblChequeNumber"
+		Me.lblChequeNumber.Left = 0.00!
+		Me.lblChequeNumber.Top = 0.22!
+		Me.lblChequeNumber.Width = 2.40!
+		Me.lblChequeNumber.Height = 0.2!
+		Me.chkEspece.Name = "chkEspece"
+		Me.chkEspece.Left = 2.50!
+		Me.chkEspece.Top = 0.22!
+		Me.chkEspece.Width = 2.40!
+		Me.chkEspece.Height = 0.2!
+		Me.chkCBancaire.Name = "chkCBancaire"
+		Me.chkCBancaire.Left = 5.00!
+		Me.chkCBancaire.Top = 0.22!
+		Me.chkCBancaire.Width = 2.40!
+		Me.chkCBancaire.Height = 0.2!
+		Me.chkCheck.Name = "chkCheck"
+		Me.chkCheck.Left = 0.00!
+		Me.chkCheck.Top = 0.44!
+		Me.chkCheck.Width = 2.40!
+		Me.chkCheck.Height = 0.2!
+		Me.chkTraite.Name = "chkTraite"
+		Me.chkTraite.Left = 2.50!
+		Me.chkTraite.Top = 0.44!
+		Me.chkTraite.Width = 2.40!
+		Me.chkTraite.Height = 0.2!
+		Me.txtChequeDate.Name = "txtChequeDate"
+		Me.txtChequeDate.Left = 5.00!
+		Me.txtChequeDate.Top = 0.44!
+		Me.txtChequeDate.Width = 2.40!
+		Me.txtChequeDate.Height = 0.2!
+		Me.txtChequeNumber.Name = "txtChequeNumber"
+		Me.txtChequeNumber.Left = 0.00!
+		Me.txtChequeNumber.Top = 0.66!
+		Me.txtChequeNumber.Width = 2.40!
+		Me.txtChequeNumber.Height = 0.2!
+		Me.lblChequeDate.Name = "lblChequeDate"
+		Me.lblChequeDate.Left = 2.50!
+		Me.lblChequeDate.Top = 0.66!
+		Me.lblChequeDate.Width = 2.40!
+		Me.lblChequeDate.Height = 0.2!
 		Me.txtReceiptNumber.Name = "txtReceiptNumber"
-		Me.txtReceiptNumber.Left = 0.00!
-		Me.txtReceiptNumber.Top = 0.22!
+		Me.txtReceiptNumber.Left = 5.00!
+		Me.txtReceiptNumber.Top = 0.66!
 		Me.txtReceiptNumber.Width = 2.40!
 		Me.txtReceiptNumber.Height = 0.2!
-		Me.picStamp.Name = "picStamp"
-		Me.picStamp.Left = 2.50!
-		Me.picStamp.Top = 0.22!
-		Me.picStamp.Width = 2.40!
-		Me.picStamp.Height = 0.2!
-		Me.lblBankAccount.Name = "lblBankAccount"
-		Me.lblBankAccount.Left = 5.00!
-		Me.lblBankAccount.Top = 0.22!
-		Me.lblBankAccount.Width = 2.40!
-		Me.lblBankAccount.Height = 0.2!
-		Me.lblTaxNumber.Name = "lblTaxNumber"
-		Me.lblTaxNumber.Left = 0.00!
-		Me.lblTaxNumber.Top = 0.44!
-		Me.lblTaxNumber.Width = 2.40!
-		Me.lblTaxNumber.Height = 0.2!
 		Me.txtTotal.Name = "txtTotal"
-		Me.txtTotal.Left = 2.50!
-		Me.txtTotal.Top = 0.44!
+		Me.txtTotal.Left = 0.00!
+		Me.txtTotal.Top = 0.88!
 		Me.txtTotal.Width = 2.40!
 		Me.txtTotal.Height = 0.2!
 		Me.txtWithholding.Name = "txtWithholding"
-		Me.txtWithholding.Left = 5.00!
-		Me.txtWithholding.Top = 0.44!
+		Me.txtWithholding.Left = 2.50!
+		Me.txtWithholding.Top = 0.88!
 		Me.txtWithholding.Width = 2.40!
 		Me.txtWithholding.Height = 0.2!
-		Me.lblDateCopy.Name = "lblDateCopy"
-		Me.lblDateCopy.Left = 0.00!
-		Me.lblDateCopy.Top = 0.66!
-		Me.lblDateCopy.Width = 2.40!
-		Me.lblDateCopy.Height = 0.2!
-		Me.lblHeader.Name = "lblHeader"
-		Me.lblHeader.Left = 2.50!
-		Me.lblHeader.Top = 0.66!
-		Me.lblHeader.Width = 2.40!
-		Me.lblHeader.Height = 0.2!
 		Me.txtNetAmount.Name = "txtNetAmount"
 		Me.txtNetAmount.Left = 5.00!
-		Me.txtNetAmount.Top = 0.66!
+		Me.txtNetAmount.Top = 0.88!
 		Me.txtNetAmount.Width = 2.40!
 		Me.txtNetAmount.Height = 0.2!
-		Me.lblTitle.Name = "lblTitle"
-		Me.lblTitle.Left = 0.00!
-		Me.lblTitle.Top = 0.88!
-		Me.lblTitle.Width = 2.40!
-		Me.lblTitle.Height = 0.2!
-		Me.txtIssuer.Name = "txtIssuer"
-		Me.txtIssuer.Left = 2.50!
-		Me.txtIssuer.Top = 0.88!
-		Me.txtIssuer.Width = 2.40!
-		Me.txtIssuer.Height = 0.2!
-		Me.lblNumber.Name = "lblNumber"
-		Me.lblNumber.Left = 5.00!
-		Me.lblNumber.Top = 0.88!
-		Me.lblNumber.Width = 2.40!
-		Me.lblNumber.Height = 0.2!
 		Me.txtStamp.Name = "txtStamp"
 		Me.txtStamp.Left = 0.00!
 		Me.txtStamp.Top = 1.10!
@@ -712,11 +744,56 @@ Partial Public Class arReceiptTaxA403
 		Me.txtObservation.Top = 1.32!
 		Me.txtObservation.Width = 2.40!
 		Me.txtObservation.Height = 0.2!
+		Me.txtWithholdingAmount.Name = "txtWithholdingAmount"
+		Me.txtWithholdingAmount.Left = 2.50!
+		Me.txtWithholdingAmount.Top = 1.32!
+		Me.txtWithholdingAmount.Width = 2.40!
+		Me.txtWithholdingAmount.Height = 0.2!
 		Me.lblCustomer.Name = "lblCustomer"
-		Me.lblCustomer.Left = 2.50!
+		Me.lblCustomer.Left = 5.00!
 		Me.lblCustomer.Top = 1.32!
 		Me.lblCustomer.Width = 2.40!
 		Me.lblCustomer.Height = 0.2!
+		Me.picStamp.Name = "picStamp"
+		Me.picStamp.Left = 0.00!
+		Me.picStamp.Top = 1.54!
+		Me.picStamp.Width = 2.40!
+		Me.picStamp.Height = 0.2!
+		Me.lblBankAccount.Name = "lblBankAccount"
+		Me.lblBankAccount.Left = 2.50!
+		Me.lblBankAccount.Top = 1.54!
+		Me.lblBankAccount.Width = 2.40!
+		Me.lblBankAccount.Height = 0.2!
+		Me.lblTaxNumber.Name = "lblTaxNumber"
+		Me.lblTaxNumber.Left = 5.00!
+		Me.lblTaxNumber.Top = 1.54!
+		Me.lblTaxNumber.Width = 2.40!
+		Me.lblTaxNumber.Height = 0.2!
+		Me.lblDateCopy.Name = "lblDateCopy"
+		Me.lblDateCopy.Left = 0.00!
+		Me.lblDateCopy.Top = 1.76!
+		Me.lblDateCopy.Width = 2.40!
+		Me.lblDateCopy.Height = 0.2!
+		Me.lblHeader.Name = "lblHeader"
+		Me.lblHeader.Left = 2.50!
+		Me.lblHeader.Top = 1.76!
+		Me.lblHeader.Width = 2.40!
+		Me.lblHeader.Height = 0.2!
+		Me.lblTitle.Name = "lblTitle"
+		Me.lblTitle.Left = 5.00!
+		Me.lblTitle.Top = 1.76!
+		Me.lblTitle.Width = 2.40!
+		Me.lblTitle.Height = 0.2!
+		Me.txtIssuer.Name = "txtIssuer"
+		Me.txtIssuer.Left = 0.00!
+		Me.txtIssuer.Top = 1.98!
+		Me.txtIssuer.Width = 2.40!
+		Me.txtIssuer.Height = 0.2!
+		Me.lblNumber.Name = "lblNumber"
+		Me.lblNumber.Left = 2.50!
+		Me.lblNumber.Top = 1.98!
+		Me.lblNumber.Width = 2.40!
+		Me.lblNumber.Height = 0.2!
 		Me.Sections.Add(Me.PageHeader1)
 		Me.Sections.Add(Me.Detail1)
 		Me.Sections.Add(Me.PageFooter1)

@@ -131,7 +131,7 @@ Partial Public Class arReceiptTaxA404
             txtPaymentDescription.Text = frmDetails.txtPaymentDetails.Text
 
             'Logo
-            bTest = Support.RecordStore.Product.PrintLogo
+            bTest = Support.RecordStore.Product.ShowLogo
             If bTest Then
                 ' The folder and file name are joined with no separator, so the stored values
                 ' must supply it. The existence check hides the picture instead of letting
@@ -149,7 +149,7 @@ Partial Public Class arReceiptTaxA404
             End If
 
             'Stamp
-            bShow = Support.RecordStore.Product.PrintStamp
+            bShow = Support.RecordStore.Product.ShowStamp
             If bShow Then
                 bTest = File.Exists(Support.DatabaseModule.MessageText & Support.RecordStore.Product.StampFile)
                 If bTest Then
@@ -167,9 +167,9 @@ Partial Public Class arReceiptTaxA404
             If bShow Then
                 ' If printing is off or this check fails, the header label keeps its
                 ' design-time text and font.
-                bTest = If(Support.SlotHolder106.Invoke(Support.SelfHolder042.Invoke(Support.RecordStore.Product.HeaderText), "", Support.ResourceReader.ReadInt32(256700) <> 0) = Support.ResourceReader.ReadInt32(256704), 1, 0) = Support.ResourceReader.ReadInt32(256708)
+                bTest = If(Support.SlotHolder106.Invoke(Support.SelfHolder042.Invoke(Support.RecordStore.Product.HeaderText1), "", Support.ResourceReader.ReadInt32(256700) <> 0) = Support.ResourceReader.ReadInt32(256704), 1, 0) = Support.ResourceReader.ReadInt32(256708)
                 If bTest Then
-                    lblHeaderText.Text = Support.StringTable2.GetString(303845) & Support.RecordStore.Product.HeaderText & Support.StringTable2.GetString(24774)
+                    lblHeaderText.Text = Support.StringTable2.GetString(303845) & Support.RecordStore.Product.HeaderText1 & Support.StringTable2.GetString(24774)
                     lblHeaderText.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256712))
                 End If
             End If
@@ -184,7 +184,7 @@ Partial Public Class arReceiptTaxA404
             End If
 
             'Dates
-            bShow = Support.RecordStore.Product.PrintTopDate
+            bShow = Support.RecordStore.Product.ShowDate
             If bShow Then
                 ' The top date needs both the product setting and the form's print-date box.
                 ' The bottom date below needs only the box.

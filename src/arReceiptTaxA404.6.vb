@@ -222,11 +222,11 @@ Partial Public Class arReceiptTaxA404
 		' The phones follow the same three-way pattern. Both phones are joined by the 130359
 		' separator, and a single phone is used alone.
 		phoneText = String.Empty
-		If If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(257208) <> 0) = ResourceReader.ReadInt32(257212), 1, 0) = ResourceReader.ReadInt32(257216) And If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257220) <> 0) = ResourceReader.ReadInt32(257224), 1, 0) = ResourceReader.ReadInt32(257228) Then
-			phoneText = SharedHolder138.Invoke("", RecordStore.Product.Phone1, StringTable2.GetString(130359), RecordStore.Product.Phone2)
-		ElseIf If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(257232) <> 0) = ResourceReader.ReadInt32(257236), 1, 0) = ResourceReader.ReadInt32(257240) And SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257244) <> 0) = ResourceReader.ReadInt32(257248) Then
-			phoneText = DayHolder.Invoke("", RecordStore.Product.Phone1)
-		ElseIf SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(257252) <> 0) = ResourceReader.ReadInt32(257256) And If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257260) <> 0) = ResourceReader.ReadInt32(257264), 1, 0) = ResourceReader.ReadInt32(257268) Then
+		If If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(257208) <> 0) = ResourceReader.ReadInt32(257212), 1, 0) = ResourceReader.ReadInt32(257216) And If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257220) <> 0) = ResourceReader.ReadInt32(257224), 1, 0) = ResourceReader.ReadInt32(257228) Then
+			phoneText = SharedHolder138.Invoke("", RecordStore.Product.Phone, StringTable2.GetString(130359), RecordStore.Product.Phone2)
+		ElseIf If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(257232) <> 0) = ResourceReader.ReadInt32(257236), 1, 0) = ResourceReader.ReadInt32(257240) And SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257244) <> 0) = ResourceReader.ReadInt32(257248) Then
+			phoneText = DayHolder.Invoke("", RecordStore.Product.Phone)
+		ElseIf SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(257252) <> 0) = ResourceReader.ReadInt32(257256) And If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257260) <> 0) = ResourceReader.ReadInt32(257264), 1, 0) = ResourceReader.ReadInt32(257268) Then
 			phoneText = DayHolder.Invoke("", RecordStore.Product.Phone2)
 		End If
 
@@ -279,10 +279,10 @@ Partial Public Class arReceiptTaxA404
 
 		' This reads the finished address back from txtAddress and appends the phones, so it must
 		' stay after the address is built. With no phones the address is left alone.
-		If If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(257416) <> 0) = ResourceReader.ReadInt32(257420), 1, 0) = ResourceReader.ReadInt32(257424) Or If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257428) <> 0) = ResourceReader.ReadInt32(257432), 1, 0) = ResourceReader.ReadInt32(257436) Then
+		If If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(257416) <> 0) = ResourceReader.ReadInt32(257420), 1, 0) = ResourceReader.ReadInt32(257424) Or If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257428) <> 0) = ResourceReader.ReadInt32(257432), 1, 0) = ResourceReader.ReadInt32(257436) Then
 			ProtectedSelfHolder040.Apply(txtAddress, InstanceHolder095.Invoke(TextConverter.Apply(txtAddress), StringTable2.GetString(130359), phoneText))
 		End If
-		ProtectedSelfHolder040.Apply(txtTaxId, DayHolder.Invoke("", RecordStore.Product.TaxId))
+		ProtectedSelfHolder040.Apply(txtTaxId, DayHolder.Invoke("", RecordStore.Product.TaxNumber))
 
 		With ReportContext.ActiveDocument.InvoiceDetail
 			' The same invoice number feeds both the text and the barcode. The barcode's

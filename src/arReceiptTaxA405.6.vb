@@ -155,7 +155,7 @@ Partial Public Class arReceiptTaxA405
                 TextSetter.Invoke(Me.lblReceivedFrom, InstanceHolder095.Execute(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPayer), StringTable2.GetString(10647)))
         End Select
 
-        ProtectedSelfHolder040.Invoke(Me.txtTaxId, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Product.TaxId)))
+        ProtectedSelfHolder040.Invoke(Me.txtTaxId, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Product.TaxNumber)))
         TextSetter.Invoke(Me.lblPayerCaption, InstanceHolder095.Execute(StringTable2.GetString(326240), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPayer), StringTable2.GetString(10647)))
 
     End Sub

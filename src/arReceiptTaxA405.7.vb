@@ -206,7 +206,7 @@ Partial Public Class arReceiptTaxA405
         ' phoneText starts empty. If none of the three tests below holds, it stays empty, and the
         ' address line still ends with its separator followed by nothing.
         phoneText = String.Empty
-        check = If(RecordStore.Product.UseShortLabels, 1, 0) = ResourceReader.ReadInt32(260748)
+        check = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(260748)
         If check Then
             ' The three tests combine the same Phone and Fax comparisons in different ways: both
             ' present, phone only, fax only. They are meant to exclude each other, so only one
@@ -258,7 +258,7 @@ Partial Public Class arReceiptTaxA405
 
         ' Chooses among three address layouts. The short-label branch also compares City with a
         ' table string and picks its separators from that.
-        check = If(RecordStore.Product.UseShortLabels, 1, 0) = ResourceReader.ReadInt32(260944)
+        check = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(260944)
         If check Then
             flag = SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(260948) <> 0) = ResourceReader.ReadInt32(260952)
             If flag Then

@@ -126,7 +126,7 @@ Partial Public Class arReceiptTaxA406
             End If
             detailForm = InvoiceDetailFormHolder.Form
         End If
-        TextSetter.Invoke(LblHeader, DayHolder.Execute("", RecordStore.Product.HeaderText))
+        TextSetter.Invoke(LblHeader, DayHolder.Execute("", RecordStore.Product.HeaderText1))
         ' The type is read again from the current document because the detail form is assigned
         ' only in the other branch.
         typeIndex = ReceiptHolder.Invoke(ReportContext.ActiveDocument.Current.CboType)

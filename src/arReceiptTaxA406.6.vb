@@ -281,7 +281,7 @@ Partial Public Class arReceiptTaxA406
                 parts(ResourceReader.ReadInt32(264596)) = ""
                 parts(ResourceReader.ReadInt32(264600)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(264604)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(264608)) = SelfHolder042.Call(RecordStore.Product.ZipCode)
+                parts(ResourceReader.ReadInt32(264608)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(264612)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(264616)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(264620)) = StringTable2.GetString(69588)
@@ -296,7 +296,7 @@ Partial Public Class arReceiptTaxA406
                 parts(ResourceReader.ReadInt32(264640)) = ""
                 parts(ResourceReader.ReadInt32(264644)) = SelfHolder042.Call(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(264648)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(264652)) = SelfHolder042.Call(RecordStore.Product.ZipCode)
+                parts(ResourceReader.ReadInt32(264652)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(264656)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(264660)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(264664)) = StringTable2.GetString(69588)
@@ -310,7 +310,7 @@ Partial Public Class arReceiptTaxA406
             parts(ResourceReader.ReadInt32(264684)) = ""
             parts(ResourceReader.ReadInt32(264688)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(264692)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(264696)) = SelfHolder042.Call(RecordStore.Product.ZipCode)
+            parts(ResourceReader.ReadInt32(264696)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
             parts(ResourceReader.ReadInt32(264700)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(264704)) = SelfHolder042.Call(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(264708)) = StringTable2.GetString(69588)
@@ -326,7 +326,7 @@ Partial Public Class arReceiptTaxA406
         i = If(SlotHolder106.Call(RecordStore.Product.Email, "", ResourceReader.ReadInt32(264724) <> 0) = ResourceReader.ReadInt32(264728), 1, 0) = ResourceReader.ReadInt32(264732) Or If(SlotHolder106.Call(RecordStore.Product.Website, "", ResourceReader.ReadInt32(264736) <> 0) = ResourceReader.ReadInt32(264740), 1, 0) = ResourceReader.ReadInt32(264744)
         If i Then ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Call(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), webLine))
         ' The registration number is always written here, whichever logo path ran.
-        ProtectedSelfHolder040.Invoke(txtCompanyId, DayHolder.Call("", RecordStore.Product.RegistrationNumber))
+        ProtectedSelfHolder040.Invoke(txtCompanyId, DayHolder.Call("", RecordStore.Product.RegistrationNo))
 
         ' The form is taken once into f so each client field reads the same instance.
         f = ReportContext.ActiveDocument.InvoiceDetail

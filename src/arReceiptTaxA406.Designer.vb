@@ -131,22 +131,14 @@ Partial Public Class arReceiptTaxA406
     Friend WithEvents txtFinalTVATTC As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtFinalCheque As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLigneInfo As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents fldAmt As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldDescription As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents fldAmt As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldMinus As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldTaxes As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldRevCode As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldRefer As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldServiceDate As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldTotal As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents TxtNote2 As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents LblExtra1 As DataDynamics.ActiveReports.Label
-    Friend WithEvents LblExtra2 As DataDynamics.ActiveReports.Label
-    Friend WithEvents LblPaid As DataDynamics.ActiveReports.Label
-    Friend WithEvents LblHeader As DataDynamics.ActiveReports.Label
-    Friend WithEvents LblTitle As DataDynamics.ActiveReports.Label
-    Friend WithEvents TxtFooter As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents LblNature As DataDynamics.ActiveReports.Label
     Friend WithEvents TxtInvoiceNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TxtGrossAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TxtNetAmount As DataDynamics.ActiveReports.TextBox
@@ -154,8 +146,17 @@ Partial Public Class arReceiptTaxA406
     Friend WithEvents TxtTax2 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TxtTotal As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TxtAmountInWords As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TxtFooter As DataDynamics.ActiveReports.TextBox
     Friend WithEvents LblDescription As DataDynamics.ActiveReports.Label
     Friend WithEvents TxtNote1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TxtNote2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents LblExtra1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents LblExtra2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents LblPaid As DataDynamics.ActiveReports.Label
+    Friend WithEvents TxtPaidAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents LblHeader As DataDynamics.ActiveReports.Label
+    Friend WithEvents LblTitle As DataDynamics.ActiveReports.Label
+    Friend WithEvents LblNature As DataDynamics.ActiveReports.Label
     Friend WithEvents lblReference As DataDynamics.ActiveReports.Label
     Friend WithEvents txtReceiptTitle As DataDynamics.ActiveReports.TextBox
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
@@ -233,8 +234,8 @@ Partial Public Class arReceiptTaxA406
         Me.txtReceiptDate = New DataDynamics.ActiveReports.TextBox()
         Me.lblPaymentDate = New DataDynamics.ActiveReports.Label()
         Me.lblReceiptDate = New DataDynamics.ActiveReports.Label()
-        Me.fldAmt = New DataDynamics.ActiveReports.TextBox()
         Me.fldDescription = New DataDynamics.ActiveReports.TextBox()
+        Me.fldAmt = New DataDynamics.ActiveReports.TextBox()
         Me.fldMinus = New DataDynamics.ActiveReports.TextBox()
         Me.fldTaxes = New DataDynamics.ActiveReports.TextBox()
         Me.fldRevCode = New DataDynamics.ActiveReports.TextBox()
@@ -243,22 +244,23 @@ Partial Public Class arReceiptTaxA406
         Me.fldTotal = New DataDynamics.ActiveReports.TextBox()
         Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
         Me.txtRemark = New DataDynamics.ActiveReports.TextBox()
-        Me.TxtNote2 = New DataDynamics.ActiveReports.TextBox()
-        Me.LblExtra1 = New DataDynamics.ActiveReports.Label()
-        Me.LblExtra2 = New DataDynamics.ActiveReports.Label()
-        Me.LblPaid = New DataDynamics.ActiveReports.Label()
-        Me.LblHeader = New DataDynamics.ActiveReports.Label()
-        Me.LblTitle = New DataDynamics.ActiveReports.Label()
-        Me.TxtFooter = New DataDynamics.ActiveReports.TextBox()
-        Me.LblNature = New DataDynamics.ActiveReports.Label()
         Me.TxtInvoiceNumber = New DataDynamics.ActiveReports.TextBox()
         Me.TxtGrossAmount = New DataDynamics.ActiveReports.TextBox()
         Me.TxtNetAmount = New DataDynamics.ActiveReports.TextBox()
         Me.TxtTax1 = New DataDynamics.ActiveReports.TextBox()
         Me.TxtTax2 = New DataDynamics.ActiveReports.TextBox()
         Me.TxtTotal = New DataDynamics.ActiveReports.TextBox()
+        Me.TxtFooter = New DataDynamics.ActiveReports.TextBox()
         Me.LblDescription = New DataDynamics.ActiveReports.Label()
         Me.TxtNote1 = New DataDynamics.ActiveReports.TextBox()
+        Me.TxtNote2 = New DataDynamics.ActiveReports.TextBox()
+        Me.LblExtra1 = New DataDynamics.ActiveReports.Label()
+        Me.LblExtra2 = New DataDynamics.ActiveReports.Label()
+        Me.LblPaid = New DataDynamics.ActiveReports.Label()
+        Me.TxtPaidAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.LblHeader = New DataDynamics.ActiveReports.Label()
+        Me.LblTitle = New DataDynamics.ActiveReports.Label()
+        Me.LblNature = New DataDynamics.ActiveReports.Label()
         '
         'PageHeaderBand
         '
@@ -528,19 +530,19 @@ Partial Public Class arReceiptTaxA406
         '
         'DetailBand
         '
-        Me.DetailBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.fldAmt, Me.fldDescription, Me.fldMinus, Me.fldTaxes, Me.fldRevCode, Me.fldRefer, Me.fldServiceDate, Me.fldTotal})
+        Me.DetailBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.fldDescription, Me.fldAmt, Me.fldMinus, Me.fldTaxes, Me.fldRevCode, Me.fldRefer, Me.fldServiceDate, Me.fldTotal})
         Me.DetailBand.Height = 0.66!
         Me.DetailBand.Name = "DetailBand"
-        Me.fldAmt.Name = "fldAmt"
-        Me.fldAmt.Left = 0.00!
-        Me.fldAmt.Top = 0.00!
-        Me.fldAmt.Width = 2.40!
-        Me.fldAmt.Height = 0.2!
         Me.fldDescription.Name = "fldDescription"
-        Me.fldDescription.Left = 2.50!
+        Me.fldDescription.Left = 0.00!
         Me.fldDescription.Top = 0.00!
         Me.fldDescription.Width = 2.40!
         Me.fldDescription.Height = 0.2!
+        Me.fldAmt.Name = "fldAmt"
+        Me.fldAmt.Left = 2.50!
+        Me.fldAmt.Top = 0.00!
+        Me.fldAmt.Width = 2.40!
+        Me.fldAmt.Height = 0.2!
         Me.fldMinus.Name = "fldMinus"
         Me.fldMinus.Left = 5.00!
         Me.fldMinus.Top = 0.00!
@@ -574,8 +576,8 @@ Partial Public Class arReceiptTaxA406
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtRemark, Me.TxtNote2, Me.LblExtra1, Me.LblExtra2, Me.LblPaid, Me.LblHeader, Me.LblTitle, Me.TxtFooter, Me.LblNature, Me.TxtInvoiceNumber, Me.TxtGrossAmount, Me.TxtNetAmount, Me.TxtTax1, Me.TxtTax2, Me.TxtTotal, Me.LblDescription, Me.TxtNote1})
-        Me.PageFooter1.Height = 1.32!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtRemark, Me.TxtInvoiceNumber, Me.TxtGrossAmount, Me.TxtNetAmount, Me.TxtTax1, Me.TxtTax2, Me.TxtTotal, Me.TxtFooter, Me.LblDescription, Me.TxtNote1, Me.TxtNote2, Me.LblExtra1, Me.LblExtra2, Me.LblPaid, Me.TxtPaidAmount, Me.LblHeader, Me.LblTitle, Me.LblNature})
+        Me.PageFooter1.Height = 1.54!
         Me.PageFooter1.Name = "PageFooter1"
         Me.txtDiscount.Name = "txtDiscount"
         Me.txtDiscount.Left = 0.00!
@@ -587,86 +589,91 @@ Partial Public Class arReceiptTaxA406
         Me.txtRemark.Top = 0.00!
         Me.txtRemark.Width = 2.40!
         Me.txtRemark.Height = 0.2!
-        Me.TxtNote2.Name = "TxtNote2"
-        Me.TxtNote2.Left = 5.00!
-        Me.TxtNote2.Top = 0.00!
-        Me.TxtNote2.Width = 2.40!
-        Me.TxtNote2.Height = 0.2!
-        Me.LblExtra1.Name = "LblExtra1"
-        Me.LblExtra1.Left = 0.00!
-        Me.LblExtra1.Top = 0.22!
-        Me.LblExtra1.Width = 2.40!
-        Me.LblExtra1.Height = 0.2!
-        Me.LblExtra2.Name = "LblExtra2"
-        Me.LblExtra2.Left = 2.50!
-        Me.LblExtra2.Top = 0.22!
-        Me.LblExtra2.Width = 2.40!
-        Me.LblExtra2.Height = 0.2!
-        Me.LblPaid.Name = "LblPaid"
-        Me.LblPaid.Left = 5.00!
-        Me.LblPaid.Top = 0.22!
-        Me.LblPaid.Width = 2.40!
-        Me.LblPaid.Height = 0.2!
-        Me.LblHeader.Name = "LblHeader"
-        Me.LblHeader.Left = 0.00!
-        Me.LblHeader.Top = 0.44!
-        Me.LblHeader.Width = 2.40!
-        Me.LblHeader.Height = 0.2!
-        Me.LblTitle.Name = "LblTitle"
-        Me.LblTitle.Left = 2.50!
-        Me.LblTitle.Top = 0.44!
-        Me.LblTitle.Width = 2.40!
-        Me.LblTitle.Height = 0.2!
+        Me.TxtInvoiceNumber.Name = "TxtInvoiceNumber"
+        Me.TxtInvoiceNumber.Left = 5.00!
+        Me.TxtInvoiceNumber.Top = 0.00!
+        Me.TxtInvoiceNumber.Width = 2.40!
+        Me.TxtInvoiceNumber.Height = 0.2!
+        Me.TxtGrossAmount.Name = "TxtGrossAmount"
+        Me.TxtGrossAmount.Left = 0.00!
+        Me.TxtGrossAmount.Top = 0.22!
+        Me.TxtGrossAmount.Width = 2.40!
+        Me.TxtGrossAmount.Height = 0.2!
+        Me.TxtNetAmount.Name = "TxtNetAmount"
+        Me.TxtNetAmount.Left = 2.50!
+        Me.TxtNetAmount.Top = 0.22!
+        Me.TxtNetAmount.Width = 2.40!
+        Me.TxtNetAmount.Height = 0.2!
+        Me.TxtTax1.Name = "TxtTax1"
+        Me.TxtTax1.Left = 5.00!
+        Me.TxtTax1.Top = 0.22!
+        Me.TxtTax1.Width = 2.40!
+        Me.TxtTax1.Height = 0.2!
+        Me.TxtTax2.Name = "TxtTax2"
+        Me.TxtTax2.Left = 0.00!
+        Me.TxtTax2.Top = 0.44!
+        Me.TxtTax2.Width = 2.40!
+        Me.TxtTax2.Height = 0.2!
+        Me.TxtTotal.Name = "TxtTotal"
+        Me.TxtTotal.Left = 2.50!
+        Me.TxtTotal.Top = 0.44!
+        Me.TxtTotal.Width = 2.40!
+        Me.TxtTotal.Height = 0.2!
         Me.TxtFooter.Name = "TxtFooter"
         Me.TxtFooter.Left = 5.00!
         Me.TxtFooter.Top = 0.44!
         Me.TxtFooter.Width = 2.40!
         Me.TxtFooter.Height = 0.2!
-        Me.LblNature.Name = "LblNature"
-        Me.LblNature.Left = 0.00!
-        Me.LblNature.Top = 0.66!
-        Me.LblNature.Width = 2.40!
-        Me.LblNature.Height = 0.2!
-        Me.TxtInvoiceNumber.Name = "TxtInvoiceNumber"
-        Me.TxtInvoiceNumber.Left = 2.50!
-        Me.TxtInvoiceNumber.Top = 0.66!
-        Me.TxtInvoiceNumber.Width = 2.40!
-        Me.TxtInvoiceNumber.Height = 0.2!
-        Me.TxtGrossAmount.Name = "TxtGrossAmount"
-        Me.TxtGrossAmount.Left = 5.00!
-        Me.TxtGrossAmount.Top = 0.66!
-        Me.TxtGrossAmount.Width = 2.40!
-        Me.TxtGrossAmount.Height = 0.2!
-        Me.TxtNetAmount.Name = "TxtNetAmount"
-        Me.TxtNetAmount.Left = 0.00!
-        Me.TxtNetAmount.Top = 0.88!
-        Me.TxtNetAmount.Width = 2.40!
-        Me.TxtNetAmount.Height = 0.2!
-        Me.TxtTax1.Name = "TxtTax1"
-        Me.TxtTax1.Left = 2.50!
-        Me.TxtTax1.Top = 0.88!
-        Me.TxtTax1.Width = 2.40!
-        Me.TxtTax1.Height = 0.2!
-        Me.TxtTax2.Name = "TxtTax2"
-        Me.TxtTax2.Left = 5.00!
-        Me.TxtTax2.Top = 0.88!
-        Me.TxtTax2.Width = 2.40!
-        Me.TxtTax2.Height = 0.2!
-        Me.TxtTotal.Name = "TxtTotal"
-        Me.TxtTotal.Left = 0.00!
-        Me.TxtTotal.Top = 1.10!
-        Me.TxtTotal.Width = 2.40!
-        Me.TxtTotal.Height = 0.2!
         Me.LblDescription.Name = "LblDescription"
-        Me.LblDescription.Left = 2.50!
-        Me.LblDescription.Top = 1.10!
+        Me.LblDescription.Left = 0.00!
+        Me.LblDescription.Top = 0.66!
         Me.LblDescription.Width = 2.40!
         Me.LblDescription.Height = 0.2!
         Me.TxtNote1.Name = "TxtNote1"
-        Me.TxtNote1.Left = 5.00!
-        Me.TxtNote1.Top = 1.10!
+        Me.TxtNote1.Left = 2.50!
+        Me.TxtNote1.Top = 0.66!
         Me.TxtNote1.Width = 2.40!
         Me.TxtNote1.Height = 0.2!
+        Me.TxtNote2.Name = "TxtNote2"
+        Me.TxtNote2.Left = 5.00!
+        Me.TxtNote2.Top = 0.66!
+        Me.TxtNote2.Width = 2.40!
+        Me.TxtNote2.Height = 0.2!
+        Me.LblExtra1.Name = "LblExtra1"
+        Me.LblExtra1.Left = 0.00!
+        Me.LblExtra1.Top = 0.88!
+        Me.LblExtra1.Width = 2.40!
+        Me.LblExtra1.Height = 0.2!
+        Me.LblExtra2.Name = "LblExtra2"
+        Me.LblExtra2.Left = 2.50!
+        Me.LblExtra2.Top = 0.88!
+        Me.LblExtra2.Width = 2.40!
+        Me.LblExtra2.Height = 0.2!
+        Me.LblPaid.Name = "LblPaid"
+        Me.LblPaid.Left = 5.00!
+        Me.LblPaid.Top = 0.88!
+        Me.LblPaid.Width = 2.40!
+        Me.LblPaid.Height = 0.2!
+        Me.TxtPaidAmount.Name = "TxtPaidAmount"
+        Me.TxtPaidAmount.Left = 0.00!
+        Me.TxtPaidAmount.Top = 1.10!
+        Me.TxtPaidAmount.Width = 2.40!
+        Me.TxtPaidAmount.Height = 0.2!
+        Me.LblHeader.Name = "LblHeader"
+        Me.LblHeader.Left = 2.50!
+        Me.LblHeader.Top = 1.10!
+        Me.LblHeader.Width = 2.40!
+        Me.LblHeader.Height = 0.2!
+        Me.LblTitle.Name = "LblTitle"
+        Me.LblTitle.Left = 5.00!
+        Me.LblTitle.Top = 1.10!
+        Me.LblTitle.Width = 2.40!
+        Me.LblTitle.Height = 0.2!
+        Me.LblNature.Name = "LblNature"
+        Me.LblNature.Left = 0.00!
+        Me.LblNature.Top = 1.32!
+        Me.LblNature.Width = 2.40!
+        Me.LblNature.Height = 0.2!
         Me.Sections.Add(Me.PageHeaderBand)
         Me.Sections.Add(Me.DetailBand)
         Me.Sections.Add(Me.PageFooter1)

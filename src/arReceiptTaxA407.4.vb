@@ -63,7 +63,7 @@ Partial Public Class arReceiptTaxA407
                 Else
                     Me.txtRemarks.Text = ""
                 End If
-                If RecordStore.Defaults.ShowLogo Then
+                If RecordStore.Product.ShowLogo Then
                     ' Checked first because Image.FromFile throws on a missing file.
                     If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
                         Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
@@ -74,10 +74,10 @@ Partial Public Class arReceiptTaxA407
                 Else
                     Me.picLogo.Visible = False
                 End If
-                If RecordStore.Defaults.ShowCompanyName Then
+                If RecordStore.Product.ShowCompanyName Then
                     ' A blank company name leaves the designer label unchanged.
-                    If Trim(RecordStore.Defaults.CompanyName) <> "" Then
-                        Me.lblCompanyName.Text = StringTable2.GetString(303845) & RecordStore.Defaults.CompanyName & StringTable2.GetString(24774)
+                    If Trim(RecordStore.Product.CompanyName) <> "" Then
+                        Me.lblCompanyName.Text = StringTable2.GetString(303845) & RecordStore.Product.CompanyName & StringTable2.GetString(24774)
                         Me.lblCompanyName.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(267140))
                     End If
                 End If
@@ -90,6 +90,6 @@ Partial Public Class arReceiptTaxA407
             Case Else
                 Me.lblReceiptNo.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
         End Select
-        Me.txtFooterNote.Text = "" & Trim(RecordStore.Defaults.ReceiptFooter)
+        Me.txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)
     End Sub
 End Class

@@ -136,7 +136,7 @@ Partial Public Class arReceiptTaxA407
 #Region "Company"
         ' The branch name is added only when this test holds. Otherwise the company name is
         ' set without it.
-        bCheck = If(SlotHolder106.Call(RecordStore.Product.BranchName, "", ConstantTable.ReadInt32(267260) <> 0) = ConstantTable.ReadInt32(267264), 1, 0) = ConstantTable.ReadInt32(267268)
+        bCheck = If(SlotHolder106.Call(RecordStore.Product.Branch, "", ConstantTable.ReadInt32(267260) <> 0) = ConstantTable.ReadInt32(267264), 1, 0) = ConstantTable.ReadInt32(267268)
         If bCheck Then
             ' Slot indices come from the table, so the joined order follows those values
             ' rather than the order of these statements. The size read here must cover every
@@ -145,7 +145,7 @@ Partial Public Class arReceiptTaxA407
             sParts(ConstantTable.ReadInt32(267276)) = ""
             sParts(ConstantTable.ReadInt32(267280)) = SelfHolder042.Call(RecordStore.Product.CompanyName)
             sParts(ConstantTable.ReadInt32(267284)) = StringTable2.GetString(344)
-            sParts(ConstantTable.ReadInt32(267288)) = RecordStore.Product.BranchName
+            sParts(ConstantTable.ReadInt32(267288)) = RecordStore.Product.Branch
             sParts(ConstantTable.ReadInt32(267292)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Call(sParts))
         Else
@@ -156,7 +156,7 @@ Partial Public Class arReceiptTaxA407
         ' the three tests holds. The tests run in order and the first that holds picks the
         ' format. LocalFormat only switches which label strings go around Phone and Fax.
         sPhone = String.Empty
-        bCheck = If(RecordStore.Product.LocalFormat, 1, 0) = ConstantTable.ReadInt32(267296)
+        bCheck = If(RecordStore.Product.UseLocalLabels, 1, 0) = ConstantTable.ReadInt32(267296)
         If bCheck Then
             bFlag = If(SlotHolder106.Call(RecordStore.Product.Phone, "", ConstantTable.ReadInt32(267300) <> 0) = ConstantTable.ReadInt32(267304), 1, 0) = ConstantTable.ReadInt32(267308) And If(SlotHolder106.Call(RecordStore.Product.Fax, "", ConstantTable.ReadInt32(267312) <> 0) = ConstantTable.ReadInt32(267316), 1, 0) = ConstantTable.ReadInt32(267320)
             If bFlag Then
@@ -205,9 +205,9 @@ Partial Public Class arReceiptTaxA407
         ' sPhone fills the last slot of every address layout below, so the phone block must
         ' run before this one. LocalFormat picks between the two Province-dependent layouts
         ' and the single general one.
-        bCheck = If(RecordStore.Product.LocalFormat, 1, 0) = ConstantTable.ReadInt32(267492)
+        bCheck = If(RecordStore.Product.UseLocalLabels, 1, 0) = ConstantTable.ReadInt32(267492)
         If bCheck Then
-            bFlag = SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.Province), StringTable2.GetString(109006), ConstantTable.ReadInt32(267496) <> 0) = ConstantTable.ReadInt32(267500)
+            bFlag = SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.Provincia), StringTable2.GetString(109006), ConstantTable.ReadInt32(267496) <> 0) = ConstantTable.ReadInt32(267500)
             If bFlag Then
                 ' Same rule as the company-name array: the created size must cover every index
                 ' written below.
@@ -215,9 +215,9 @@ Partial Public Class arReceiptTaxA407
                 sParts(ConstantTable.ReadInt32(267508)) = ""
                 sParts(ConstantTable.ReadInt32(267512)) = RecordStore.Product.Address
                 sParts(ConstantTable.ReadInt32(267516)) = StringTable2.GetString(69591)
-                sParts(ConstantTable.ReadInt32(267520)) = SelfHolder042.Call(RecordStore.Product.District)
+                sParts(ConstantTable.ReadInt32(267520)) = SelfHolder042.Call(RecordStore.Product.Area)
                 sParts(ConstantTable.ReadInt32(267524)) = StringTable2.GetString(69588)
-                sParts(ConstantTable.ReadInt32(267528)) = SelfHolder042.Call(RecordStore.Product.Province)
+                sParts(ConstantTable.ReadInt32(267528)) = SelfHolder042.Call(RecordStore.Product.Provincia)
                 sParts(ConstantTable.ReadInt32(267532)) = StringTable2.GetString(69588)
                 sParts(ConstantTable.ReadInt32(267536)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
                 sParts(ConstantTable.ReadInt32(267540)) = StringTable2.GetString(130359)
@@ -228,9 +228,9 @@ Partial Public Class arReceiptTaxA407
                 sParts(ConstantTable.ReadInt32(267552)) = ""
                 sParts(ConstantTable.ReadInt32(267556)) = SelfHolder042.Call(RecordStore.Product.Address)
                 sParts(ConstantTable.ReadInt32(267560)) = StringTable2.GetString(69574)
-                sParts(ConstantTable.ReadInt32(267564)) = SelfHolder042.Call(RecordStore.Product.District)
+                sParts(ConstantTable.ReadInt32(267564)) = SelfHolder042.Call(RecordStore.Product.Area)
                 sParts(ConstantTable.ReadInt32(267568)) = StringTable2.GetString(69581)
-                sParts(ConstantTable.ReadInt32(267572)) = SelfHolder042.Call(RecordStore.Product.Province)
+                sParts(ConstantTable.ReadInt32(267572)) = SelfHolder042.Call(RecordStore.Product.Provincia)
                 sParts(ConstantTable.ReadInt32(267576)) = StringTable2.GetString(69588)
                 sParts(ConstantTable.ReadInt32(267580)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
                 sParts(ConstantTable.ReadInt32(267584)) = StringTable2.GetString(130359)
@@ -242,9 +242,9 @@ Partial Public Class arReceiptTaxA407
             sParts(ConstantTable.ReadInt32(267596)) = ""
             sParts(ConstantTable.ReadInt32(267600)) = RecordStore.Product.Address
             sParts(ConstantTable.ReadInt32(267604)) = StringTable2.GetString(69588)
-            sParts(ConstantTable.ReadInt32(267608)) = SelfHolder042.Call(RecordStore.Product.District)
+            sParts(ConstantTable.ReadInt32(267608)) = SelfHolder042.Call(RecordStore.Product.Area)
             sParts(ConstantTable.ReadInt32(267612)) = StringTable2.GetString(69588)
-            sParts(ConstantTable.ReadInt32(267616)) = SelfHolder042.Call(RecordStore.Product.Province)
+            sParts(ConstantTable.ReadInt32(267616)) = SelfHolder042.Call(RecordStore.Product.Provincia)
             sParts(ConstantTable.ReadInt32(267620)) = StringTable2.GetString(69588)
             sParts(ConstantTable.ReadInt32(267624)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
             sParts(ConstantTable.ReadInt32(267628)) = StringTable2.GetString(130359)
@@ -257,7 +257,7 @@ Partial Public Class arReceiptTaxA407
         ' Visual Basic, so both the Email and the Website comparisons always run.
         bCheck = If(SlotHolder106.Call(RecordStore.Product.Email, "", ConstantTable.ReadInt32(267636) <> 0) = ConstantTable.ReadInt32(267640), 1, 0) = ConstantTable.ReadInt32(267644) Or If(SlotHolder106.Call(RecordStore.Product.Website, "", ConstantTable.ReadInt32(267648) <> 0) = ConstantTable.ReadInt32(267652), 1, 0) = ConstantTable.ReadInt32(267656)
         If bCheck Then ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Call(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), sContact))
-        ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Call("", RecordStore.Product.TaxId))
+        ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Call("", RecordStore.Product.TaxNumber))
 #End Region
 
 #Region "Customer"

@@ -100,9 +100,9 @@ Partial Public Class arReceiptTaxA408
             If blnCheck2 Then
                 ' Header1 is written only when this check on its trimmed text passes, while
                 ' Header2 is written whenever ShowHeader2 is on.
-                blnCheck = (If(Support.SlotHolder106.Execute(Support.SelfHolder042.Execute(Support.RecordStore.Product.Header1), "", Support.ResourceReader.ReadInt32(270256) <> 0) = Support.ResourceReader.ReadInt32(270260), 1, 0) = Support.ResourceReader.ReadInt32(270264))
+                blnCheck = (If(Support.SlotHolder106.Execute(Support.SelfHolder042.Execute(Support.RecordStore.Product.HeaderLine1), "", Support.ResourceReader.ReadInt32(270256) <> 0) = Support.ResourceReader.ReadInt32(270260), 1, 0) = Support.ResourceReader.ReadInt32(270264))
                 If blnCheck Then
-                    Support.TextSetter.Invoke(Me.TxtHeader1, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(303845), Support.RecordStore.Product.Header1, Support.StringTable2.GetString(24774)))
+                    Support.TextSetter.Invoke(Me.TxtHeader1, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(303845), Support.RecordStore.Product.HeaderLine1, Support.StringTable2.GetString(24774)))
                     ' The font name and size come from stored values, not from the report
                     ' designer.
                     Support.Holder0452.Invoke(Me.TxtHeader1, Support.SharedHolder015.Execute(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(270268)))
@@ -111,7 +111,7 @@ Partial Public Class arReceiptTaxA408
 
             blnCheck2 = Support.RecordStore.Product.ShowHeader2
             If blnCheck2 Then
-                Support.TextSetter.Invoke(Me.TxtHeader2, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(303845), Support.RecordStore.Product.Header2, Support.StringTable2.GetString(24774)))
+                Support.TextSetter.Invoke(Me.TxtHeader2, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(303845), Support.RecordStore.Product.HeaderLine2, Support.StringTable2.GetString(24774)))
                 Support.Holder0452.Invoke(Me.TxtHeader2, Support.SharedHolder015.Execute(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(270272)))
             End If
 

@@ -80,11 +80,6 @@ Partial Public Class arReceiptTaxA408
 	Friend WithEvents txtDescription As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtTax As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents TxtHeader1 As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents TxtHeader2 As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents TxtCompanyName As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents TxtDocumentTitle As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents TxtDocumentNoFooter As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents TxtInvoiceNo As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents TxtNetAmount As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents TxtDeposit As DataDynamics.ActiveReports.TextBox
@@ -92,7 +87,13 @@ Partial Public Class arReceiptTaxA408
 	Friend WithEvents TxtPaidAmount As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents TxtPaidAmountText As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents TxtCustomerName As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAmountPaid As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents PicLogo As DataDynamics.ActiveReports.Picture
+	Friend WithEvents TxtHeader1 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents TxtHeader2 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents TxtCompanyName As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents TxtDocumentTitle As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents TxtDocumentNoFooter As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtHeaderRecTax As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtHeaderFPA As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtCompanyInfo As DataDynamics.ActiveReports.TextBox
@@ -147,8 +148,8 @@ Partial Public Class arReceiptTaxA408
 		Me.TextBox8 = New DataDynamics.ActiveReports.TextBox()
 		Me.TextBox9 = New DataDynamics.ActiveReports.TextBox()
 		Me.txtAddress = New DataDynamics.ActiveReports.TextBox()
-		Me.TxtCompanyName = New DataDynamics.ActiveReports.TextBox()
 		Me.PicLogo = New DataDynamics.ActiveReports.Picture()
+		Me.TxtCompanyName = New DataDynamics.ActiveReports.TextBox()
 		Me.txtTaxID = New DataDynamics.ActiveReports.TextBox()
 		Me.lblDate = New DataDynamics.ActiveReports.Label()
 		Me.txtDate = New DataDynamics.ActiveReports.TextBox()
@@ -177,10 +178,6 @@ Partial Public Class arReceiptTaxA408
 		Me.txtTax = New DataDynamics.ActiveReports.TextBox()
 		Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
 		Me.txtRemark = New DataDynamics.ActiveReports.TextBox()
-		Me.TxtHeader1 = New DataDynamics.ActiveReports.TextBox()
-		Me.TxtHeader2 = New DataDynamics.ActiveReports.TextBox()
-		Me.TxtDocumentTitle = New DataDynamics.ActiveReports.TextBox()
-		Me.TxtDocumentNoFooter = New DataDynamics.ActiveReports.TextBox()
 		Me.TxtInvoiceNo = New DataDynamics.ActiveReports.TextBox()
 		Me.TxtNetAmount = New DataDynamics.ActiveReports.TextBox()
 		Me.TxtDeposit = New DataDynamics.ActiveReports.TextBox()
@@ -188,10 +185,15 @@ Partial Public Class arReceiptTaxA408
 		Me.TxtPaidAmount = New DataDynamics.ActiveReports.TextBox()
 		Me.TxtPaidAmountText = New DataDynamics.ActiveReports.TextBox()
 		Me.TxtCustomerName = New DataDynamics.ActiveReports.TextBox()
+		Me.txtAmountPaid = New DataDynamics.ActiveReports.TextBox()
+		Me.TxtHeader1 = New DataDynamics.ActiveReports.TextBox()
+		Me.TxtHeader2 = New DataDynamics.ActiveReports.TextBox()
+		Me.TxtDocumentTitle = New DataDynamics.ActiveReports.TextBox()
+		Me.TxtDocumentNoFooter = New DataDynamics.ActiveReports.TextBox()
 		'
 		'PageHeaderSection
 		'
-		Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TaxIdTextBox, Me.TotalTextBox, Me.TaxTextBox, Me.CustomerLabel, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.txtAddress, Me.TxtCompanyName, Me.PicLogo, Me.txtTaxID, Me.lblDate, Me.txtDate, Me.txtHeaderRecTax, Me.txtHeaderFPA, Me.txtCompanyInfo, Me.txtCompanyTaxId, Me.txtName, Me.lblName, Me.txtCode, Me.txtTitle, Me.txtCity, Me.txtArea, Me.txtCustomerAddress, Me.txtProfession, Me.txtTaxOffice, Me.txtTime, Me.txtNumber, Me.lblTime})
+		Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TaxIdTextBox, Me.TotalTextBox, Me.TaxTextBox, Me.CustomerLabel, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.txtAddress, Me.PicLogo, Me.TxtCompanyName, Me.txtTaxID, Me.lblDate, Me.txtDate, Me.txtHeaderRecTax, Me.txtHeaderFPA, Me.txtCompanyInfo, Me.txtCompanyTaxId, Me.txtName, Me.lblName, Me.txtCode, Me.txtTitle, Me.txtCity, Me.txtArea, Me.txtCustomerAddress, Me.txtProfession, Me.txtTaxOffice, Me.txtTime, Me.txtNumber, Me.lblTime})
 		Me.PageHeaderSection.Height = 3.96!
 		Me.PageHeaderSection.Name = "PageHeaderSection"
 		Me.TaxIdTextBox.Name = "TaxIdTextBox"
@@ -354,16 +356,16 @@ Partial Public Class arReceiptTaxA408
 		Me.txtAddress.Top = 2.20!
 		Me.txtAddress.Width = 2.40!
 		Me.txtAddress.Height = 0.2!
-		Me.TxtCompanyName.Name = "TxtCompanyName"
-		Me.TxtCompanyName.Left = 5.00!
-		Me.TxtCompanyName.Top = 2.20!
-		Me.TxtCompanyName.Width = 2.40!
-		Me.TxtCompanyName.Height = 0.2!
 		Me.PicLogo.Name = "PicLogo"
-		Me.PicLogo.Left = 0.00!
-		Me.PicLogo.Top = 2.42!
+		Me.PicLogo.Left = 5.00!
+		Me.PicLogo.Top = 2.20!
 		Me.PicLogo.Width = 2.40!
 		Me.PicLogo.Height = 0.2!
+		Me.TxtCompanyName.Name = "TxtCompanyName"
+		Me.TxtCompanyName.Left = 0.00!
+		Me.TxtCompanyName.Top = 2.42!
+		Me.TxtCompanyName.Width = 2.40!
+		Me.TxtCompanyName.Height = 0.2!
 		Me.txtTaxID.Name = "txtTaxID"
 		Me.txtTaxID.Left = 2.50!
 		Me.txtTaxID.Top = 2.42!
@@ -503,7 +505,7 @@ Partial Public Class arReceiptTaxA408
 		'
 		'PageFooterSection
 		'
-		Me.PageFooterSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtRemark, Me.TxtHeader1, Me.TxtHeader2, Me.TxtDocumentTitle, Me.TxtDocumentNoFooter, Me.TxtInvoiceNo, Me.TxtNetAmount, Me.TxtDeposit, Me.TxtVat, Me.TxtPaidAmount, Me.TxtPaidAmountText, Me.TxtCustomerName})
+		Me.PageFooterSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtRemark, Me.TxtInvoiceNo, Me.TxtNetAmount, Me.TxtDeposit, Me.TxtVat, Me.TxtPaidAmount, Me.TxtPaidAmountText, Me.TxtCustomerName, Me.txtAmountPaid, Me.TxtHeader1, Me.TxtHeader2, Me.TxtDocumentTitle, Me.TxtDocumentNoFooter})
 		Me.PageFooterSection.Height = 1.10!
 		Me.PageFooterSection.Name = "PageFooterSection"
 		Me.txtDiscount.Name = "txtDiscount"
@@ -516,61 +518,66 @@ Partial Public Class arReceiptTaxA408
 		Me.txtRemark.Top = 0.00!
 		Me.txtRemark.Width = 2.40!
 		Me.txtRemark.Height = 0.2!
-		Me.TxtHeader1.Name = "TxtHeader1"
-		Me.TxtHeader1.Left = 5.00!
-		Me.TxtHeader1.Top = 0.00!
-		Me.TxtHeader1.Width = 2.40!
-		Me.TxtHeader1.Height = 0.2!
-		Me.TxtHeader2.Name = "TxtHeader2"
-		Me.TxtHeader2.Left = 0.00!
-		Me.TxtHeader2.Top = 0.22!
-		Me.TxtHeader2.Width = 2.40!
-		Me.TxtHeader2.Height = 0.2!
-		Me.TxtDocumentTitle.Name = "TxtDocumentTitle"
-		Me.TxtDocumentTitle.Left = 2.50!
-		Me.TxtDocumentTitle.Top = 0.22!
-		Me.TxtDocumentTitle.Width = 2.40!
-		Me.TxtDocumentTitle.Height = 0.2!
-		Me.TxtDocumentNoFooter.Name = "TxtDocumentNoFooter"
-		Me.TxtDocumentNoFooter.Left = 5.00!
-		Me.TxtDocumentNoFooter.Top = 0.22!
-		Me.TxtDocumentNoFooter.Width = 2.40!
-		Me.TxtDocumentNoFooter.Height = 0.2!
 		Me.TxtInvoiceNo.Name = "TxtInvoiceNo"
-		Me.TxtInvoiceNo.Left = 0.00!
-		Me.TxtInvoiceNo.Top = 0.44!
+		Me.TxtInvoiceNo.Left = 5.00!
+		Me.TxtInvoiceNo.Top = 0.00!
 		Me.TxtInvoiceNo.Width = 2.40!
 		Me.TxtInvoiceNo.Height = 0.2!
 		Me.TxtNetAmount.Name = "TxtNetAmount"
-		Me.TxtNetAmount.Left = 2.50!
-		Me.TxtNetAmount.Top = 0.44!
+		Me.TxtNetAmount.Left = 0.00!
+		Me.TxtNetAmount.Top = 0.22!
 		Me.TxtNetAmount.Width = 2.40!
 		Me.TxtNetAmount.Height = 0.2!
 		Me.TxtDeposit.Name = "TxtDeposit"
-		Me.TxtDeposit.Left = 5.00!
-		Me.TxtDeposit.Top = 0.44!
+		Me.TxtDeposit.Left = 2.50!
+		Me.TxtDeposit.Top = 0.22!
 		Me.TxtDeposit.Width = 2.40!
 		Me.TxtDeposit.Height = 0.2!
 		Me.TxtVat.Name = "TxtVat"
-		Me.TxtVat.Left = 0.00!
-		Me.TxtVat.Top = 0.66!
+		Me.TxtVat.Left = 5.00!
+		Me.TxtVat.Top = 0.22!
 		Me.TxtVat.Width = 2.40!
 		Me.TxtVat.Height = 0.2!
 		Me.TxtPaidAmount.Name = "TxtPaidAmount"
-		Me.TxtPaidAmount.Left = 2.50!
-		Me.TxtPaidAmount.Top = 0.66!
+		Me.TxtPaidAmount.Left = 0.00!
+		Me.TxtPaidAmount.Top = 0.44!
 		Me.TxtPaidAmount.Width = 2.40!
 		Me.TxtPaidAmount.Height = 0.2!
 		Me.TxtPaidAmountText.Name = "TxtPaidAmountText"
-		Me.TxtPaidAmountText.Left = 5.00!
-		Me.TxtPaidAmountText.Top = 0.66!
+		Me.TxtPaidAmountText.Left = 2.50!
+		Me.TxtPaidAmountText.Top = 0.44!
 		Me.TxtPaidAmountText.Width = 2.40!
 		Me.TxtPaidAmountText.Height = 0.2!
 		Me.TxtCustomerName.Name = "TxtCustomerName"
-		Me.TxtCustomerName.Left = 0.00!
-		Me.TxtCustomerName.Top = 0.88!
+		Me.TxtCustomerName.Left = 5.00!
+		Me.TxtCustomerName.Top = 0.44!
 		Me.TxtCustomerName.Width = 2.40!
 		Me.TxtCustomerName.Height = 0.2!
+		Me.txtAmountPaid.Name = "txtAmountPaid"
+		Me.txtAmountPaid.Left = 0.00!
+		Me.txtAmountPaid.Top = 0.66!
+		Me.txtAmountPaid.Width = 2.40!
+		Me.txtAmountPaid.Height = 0.2!
+		Me.TxtHeader1.Name = "TxtHeader1"
+		Me.TxtHeader1.Left = 2.50!
+		Me.TxtHeader1.Top = 0.66!
+		Me.TxtHeader1.Width = 2.40!
+		Me.TxtHeader1.Height = 0.2!
+		Me.TxtHeader2.Name = "TxtHeader2"
+		Me.TxtHeader2.Left = 5.00!
+		Me.TxtHeader2.Top = 0.66!
+		Me.TxtHeader2.Width = 2.40!
+		Me.TxtHeader2.Height = 0.2!
+		Me.TxtDocumentTitle.Name = "TxtDocumentTitle"
+		Me.TxtDocumentTitle.Left = 0.00!
+		Me.TxtDocumentTitle.Top = 0.88!
+		Me.TxtDocumentTitle.Width = 2.40!
+		Me.TxtDocumentTitle.Height = 0.2!
+		Me.TxtDocumentNoFooter.Name = "TxtDocumentNoFooter"
+		Me.TxtDocumentNoFooter.Left = 2.50!
+		Me.TxtDocumentNoFooter.Top = 0.88!
+		Me.TxtDocumentNoFooter.Width = 2.40!
+		Me.TxtDocumentNoFooter.Height = 0.2!
 		Me.Sections.Add(Me.PageHeaderSection)
 		Me.Sections.Add(Me.DetailSection)
 		Me.Sections.Add(Me.PageFooterSection)

@@ -73,13 +73,13 @@ Partial Public Class arReceiptTaxA409
             Else
                 ProtectedSelfHolder040.Invoke(txtRemarks, "")
             End If
-            blnCondition = RecordStore.Defaults.ShowLogo
+            blnCondition = RecordStore.Product.ShowLogo
             If blnCondition Then
                 ' The logo is loaded only when this check on the combined path and file name
                 ' passes.
-                blnCheck = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName))
+                blnCheck = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile))
                 If blnCheck Then
-                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(273780) <> 0)
                 Else
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(273784) <> 0)
@@ -88,13 +88,13 @@ Partial Public Class arReceiptTaxA409
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(273788) <> 0)
             End If
             Holder009.Invoke(lblSignature, ResourceReader.ReadInt32(273792) <> 0)
-            blnCheck = RecordStore.Defaults.ShowTaxNumber
+            blnCheck = RecordStore.Product.ShowTaxId
             If blnCheck Then
                 ' The tax number label changes only when this check on the trimmed tax number
                 ' passes, and it is left as designed otherwise.
-                blnCondition = If(SlotHolder106.Call(SelfHolder042.Call(RecordStore.Defaults.TaxNumber), "", ResourceReader.ReadInt32(273796) <> 0) = ResourceReader.ReadInt32(273800), 1, 0) = ResourceReader.ReadInt32(273804)
+                blnCondition = If(SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.TaxNumber), "", ResourceReader.ReadInt32(273796) <> 0) = ResourceReader.ReadInt32(273800), 1, 0) = ResourceReader.ReadInt32(273804)
                 If blnCondition Then
-                    TextSetter.Invoke(lblTaxNumber, InstanceHolder095.Call(StringTable2.GetString(303845), RecordStore.Defaults.TaxNumber, StringTable2.GetString(24774)))
+                    TextSetter.Invoke(lblTaxNumber, InstanceHolder095.Call(StringTable2.GetString(303845), RecordStore.Product.TaxNumber, StringTable2.GetString(24774)))
                     Holder0452.Invoke(lblTaxNumber, SharedHolder015.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(273808)))
                 End If
             End If
@@ -111,7 +111,7 @@ Partial Public Class arReceiptTaxA409
         End If
         ' This runs after both branches, so the footer note cleared for credit notes is filled
         ' again from the defaults.
-        ProtectedSelfHolder040.Invoke(txtFooterNote, DayHolder.Call("", SelfHolder042.Call(RecordStore.Defaults.FooterText)))
+        ProtectedSelfHolder040.Invoke(txtFooterNote, DayHolder.Call("", SelfHolder042.Call(RecordStore.Product.FooterText)))
     End Sub
 
 End Class

@@ -3,8 +3,6 @@ Partial Public Class arReceiptTaxA409
 
     Private WithEvents PageFooter1 As DataDynamics.ActiveReports.PageFooter
 
-    Friend WithEvents txtTax As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents txtAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtField01 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtField02 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtField03 As DataDynamics.ActiveReports.TextBox
@@ -30,12 +28,12 @@ Partial Public Class arReceiptTaxA409
     Friend WithEvents txtDescription As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtUnitPrice As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTax As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtField22 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtUnit As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTitle As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblReceiptNo As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblPaymentDetails As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtFooterNote As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtInvoiceNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTotalAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtDiscountAmount As DataDynamics.ActiveReports.TextBox
@@ -44,11 +42,16 @@ Partial Public Class arReceiptTaxA409
     Friend WithEvents txtOtherTax As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtGrandTotal As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtFooterNote As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtRemarks As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblDiscountCaption As DataDynamics.ActiveReports.Label
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents lblSignature As DataDynamics.ActiveReports.Label
     Friend WithEvents lblTaxNumber As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentDetails As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblTitle As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblNote As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblSubtitle As DataDynamics.ActiveReports.Label
     Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtDetails As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompanyInfo As DataDynamics.ActiveReports.TextBox
@@ -67,8 +70,6 @@ Partial Public Class arReceiptTaxA409
     Friend WithEvents txtVehicle As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblIssueTime As DataDynamics.ActiveReports.Label
     Friend WithEvents lblDeliveryDate As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblNote As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblSubtitle As DataDynamics.ActiveReports.Label
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeReport()
@@ -101,6 +102,9 @@ Partial Public Class arReceiptTaxA409
         Me.lblReceiptNo = New DataDynamics.ActiveReports.Label()
         Me.txtRemarks = New DataDynamics.ActiveReports.TextBox()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
+        Me.lblTitle = New DataDynamics.ActiveReports.Label()
+        Me.lblNote = New DataDynamics.ActiveReports.Label()
+        Me.lblSubtitle = New DataDynamics.ActiveReports.Label()
         Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
         Me.txtDetails = New DataDynamics.ActiveReports.TextBox()
         Me.txtCompanyInfo = New DataDynamics.ActiveReports.TextBox()
@@ -119,17 +123,13 @@ Partial Public Class arReceiptTaxA409
         Me.txtVehicle = New DataDynamics.ActiveReports.TextBox()
         Me.lblIssueTime = New DataDynamics.ActiveReports.Label()
         Me.lblDeliveryDate = New DataDynamics.ActiveReports.Label()
-        Me.lblNote = New DataDynamics.ActiveReports.Label()
-        Me.lblSubtitle = New DataDynamics.ActiveReports.Label()
-        Me.txtTax = New DataDynamics.ActiveReports.TextBox()
-        Me.txtAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineNo = New DataDynamics.ActiveReports.TextBox()
         Me.txtDescription = New DataDynamics.ActiveReports.TextBox()
         Me.txtQuantity = New DataDynamics.ActiveReports.TextBox()
         Me.txtUnitPrice = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTax = New DataDynamics.ActiveReports.TextBox()
+        Me.txtAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtUnit = New DataDynamics.ActiveReports.TextBox()
-        Me.lblPaymentDetails = New DataDynamics.ActiveReports.Label()
-        Me.txtFooterNote = New DataDynamics.ActiveReports.TextBox()
         Me.txtInvoiceNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtTotalAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtDiscountAmount = New DataDynamics.ActiveReports.TextBox()
@@ -138,13 +138,15 @@ Partial Public Class arReceiptTaxA409
         Me.txtOtherTax = New DataDynamics.ActiveReports.TextBox()
         Me.txtGrandTotal = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmountInWords = New DataDynamics.ActiveReports.TextBox()
+        Me.txtFooterNote = New DataDynamics.ActiveReports.TextBox()
         Me.lblDiscountCaption = New DataDynamics.ActiveReports.Label()
         Me.lblSignature = New DataDynamics.ActiveReports.Label()
         Me.lblTaxNumber = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentDetails = New DataDynamics.ActiveReports.Label()
         '
         'HeaderSection
         '
-        Me.HeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtField01, Me.txtField02, Me.txtField03, Me.txtField04, Me.txtField05, Me.txtField06, Me.txtField07, Me.txtField08, Me.txtField09, Me.txtField10, Me.txtField11, Me.txtField12, Me.txtField13, Me.txtField14, Me.txtField15, Me.txtField16, Me.txtField17, Me.txtField18, Me.txtField19, Me.txtField20, Me.txtField21, Me.txtField22, Me.txtTitle, Me.lblReceiptNo, Me.txtRemarks, Me.picLogo, Me.txtCompanyName, Me.txtDetails, Me.txtCompanyInfo, Me.txtTaxDetails, Me.txtNumber, Me.bcNumber, Me.txtSeries, Me.txtCustomer, Me.txtPaymentMethod, Me.txtPurpose, Me.txtPaymentDetails, Me.txtLoading, Me.txtDelivery, Me.txtIssueTime, Me.txtDeliveryDate, Me.txtVehicle, Me.lblIssueTime, Me.lblDeliveryDate, Me.lblNote, Me.lblSubtitle})
+        Me.HeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtField01, Me.txtField02, Me.txtField03, Me.txtField04, Me.txtField05, Me.txtField06, Me.txtField07, Me.txtField08, Me.txtField09, Me.txtField10, Me.txtField11, Me.txtField12, Me.txtField13, Me.txtField14, Me.txtField15, Me.txtField16, Me.txtField17, Me.txtField18, Me.txtField19, Me.txtField20, Me.txtField21, Me.txtField22, Me.txtTitle, Me.lblReceiptNo, Me.txtRemarks, Me.picLogo, Me.lblTitle, Me.lblNote, Me.lblSubtitle, Me.txtCompanyName, Me.txtDetails, Me.txtCompanyInfo, Me.txtTaxDetails, Me.txtNumber, Me.bcNumber, Me.txtSeries, Me.txtCustomer, Me.txtPaymentMethod, Me.txtPurpose, Me.txtPaymentDetails, Me.txtLoading, Me.txtDelivery, Me.txtIssueTime, Me.txtDeliveryDate, Me.txtVehicle, Me.lblIssueTime, Me.lblDeliveryDate})
         Me.HeaderSection.Height = 3.52!
         Me.HeaderSection.Name = "HeaderSection"
         Me.txtField01.Name = "txtField01"
@@ -277,142 +279,147 @@ Partial Public Class arReceiptTaxA409
         Me.picLogo.Top = 1.76!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Left = 5.00!
+        Me.lblTitle.Top = 1.76!
+        Me.lblTitle.Width = 2.40!
+        Me.lblTitle.Height = 0.2!
+        Me.lblNote.Name = "lblNote"
+        Me.lblNote.Left = 0.00!
+        Me.lblNote.Top = 1.98!
+        Me.lblNote.Width = 2.40!
+        Me.lblNote.Height = 0.2!
+        Me.lblSubtitle.Name = "lblSubtitle"
+        Me.lblSubtitle.Left = 2.50!
+        Me.lblSubtitle.Top = 1.98!
+        Me.lblSubtitle.Width = 2.40!
+        Me.lblSubtitle.Height = 0.2!
         Me.txtCompanyName.Name = "txtCompanyName"
         Me.txtCompanyName.Left = 5.00!
-        Me.txtCompanyName.Top = 1.76!
+        Me.txtCompanyName.Top = 1.98!
         Me.txtCompanyName.Width = 2.40!
         Me.txtCompanyName.Height = 0.2!
         Me.txtDetails.Name = "txtDetails"
         Me.txtDetails.Left = 0.00!
-        Me.txtDetails.Top = 1.98!
+        Me.txtDetails.Top = 2.20!
         Me.txtDetails.Width = 2.40!
         Me.txtDetails.Height = 0.2!
         Me.txtCompanyInfo.Name = "txtCompanyInfo"
         Me.txtCompanyInfo.Left = 2.50!
-        Me.txtCompanyInfo.Top = 1.98!
+        Me.txtCompanyInfo.Top = 2.20!
         Me.txtCompanyInfo.Width = 2.40!
         Me.txtCompanyInfo.Height = 0.2!
         Me.txtTaxDetails.Name = "txtTaxDetails"
         Me.txtTaxDetails.Left = 5.00!
-        Me.txtTaxDetails.Top = 1.98!
+        Me.txtTaxDetails.Top = 2.20!
         Me.txtTaxDetails.Width = 2.40!
         Me.txtTaxDetails.Height = 0.2!
         Me.txtNumber.Name = "txtNumber"
         Me.txtNumber.Left = 0.00!
-        Me.txtNumber.Top = 2.20!
+        Me.txtNumber.Top = 2.42!
         Me.txtNumber.Width = 2.40!
         Me.txtNumber.Height = 0.2!
         Me.bcNumber.Name = "bcNumber"
         Me.bcNumber.Left = 2.50!
-        Me.bcNumber.Top = 2.20!
+        Me.bcNumber.Top = 2.42!
         Me.bcNumber.Width = 2.40!
         Me.bcNumber.Height = 0.2!
         Me.txtSeries.Name = "txtSeries"
         Me.txtSeries.Left = 5.00!
-        Me.txtSeries.Top = 2.20!
+        Me.txtSeries.Top = 2.42!
         Me.txtSeries.Width = 2.40!
         Me.txtSeries.Height = 0.2!
         Me.txtCustomer.Name = "txtCustomer"
         Me.txtCustomer.Left = 0.00!
-        Me.txtCustomer.Top = 2.42!
+        Me.txtCustomer.Top = 2.64!
         Me.txtCustomer.Width = 2.40!
         Me.txtCustomer.Height = 0.2!
         Me.txtPaymentMethod.Name = "txtPaymentMethod"
         Me.txtPaymentMethod.Left = 2.50!
-        Me.txtPaymentMethod.Top = 2.42!
+        Me.txtPaymentMethod.Top = 2.64!
         Me.txtPaymentMethod.Width = 2.40!
         Me.txtPaymentMethod.Height = 0.2!
         Me.txtPurpose.Name = "txtPurpose"
         Me.txtPurpose.Left = 5.00!
-        Me.txtPurpose.Top = 2.42!
+        Me.txtPurpose.Top = 2.64!
         Me.txtPurpose.Width = 2.40!
         Me.txtPurpose.Height = 0.2!
         Me.txtPaymentDetails.Name = "txtPaymentDetails"
         Me.txtPaymentDetails.Left = 0.00!
-        Me.txtPaymentDetails.Top = 2.64!
+        Me.txtPaymentDetails.Top = 2.86!
         Me.txtPaymentDetails.Width = 2.40!
         Me.txtPaymentDetails.Height = 0.2!
         Me.txtLoading.Name = "txtLoading"
         Me.txtLoading.Left = 2.50!
-        Me.txtLoading.Top = 2.64!
+        Me.txtLoading.Top = 2.86!
         Me.txtLoading.Width = 2.40!
         Me.txtLoading.Height = 0.2!
         Me.txtDelivery.Name = "txtDelivery"
         Me.txtDelivery.Left = 5.00!
-        Me.txtDelivery.Top = 2.64!
+        Me.txtDelivery.Top = 2.86!
         Me.txtDelivery.Width = 2.40!
         Me.txtDelivery.Height = 0.2!
         Me.txtIssueTime.Name = "txtIssueTime"
         Me.txtIssueTime.Left = 0.00!
-        Me.txtIssueTime.Top = 2.86!
+        Me.txtIssueTime.Top = 3.08!
         Me.txtIssueTime.Width = 2.40!
         Me.txtIssueTime.Height = 0.2!
         Me.txtDeliveryDate.Name = "txtDeliveryDate"
         Me.txtDeliveryDate.Left = 2.50!
-        Me.txtDeliveryDate.Top = 2.86!
+        Me.txtDeliveryDate.Top = 3.08!
         Me.txtDeliveryDate.Width = 2.40!
         Me.txtDeliveryDate.Height = 0.2!
         Me.txtVehicle.Name = "txtVehicle"
         Me.txtVehicle.Left = 5.00!
-        Me.txtVehicle.Top = 2.86!
+        Me.txtVehicle.Top = 3.08!
         Me.txtVehicle.Width = 2.40!
         Me.txtVehicle.Height = 0.2!
         Me.lblIssueTime.Name = "lblIssueTime"
         Me.lblIssueTime.Left = 0.00!
-        Me.lblIssueTime.Top = 3.08!
+        Me.lblIssueTime.Top = 3.30!
         Me.lblIssueTime.Width = 2.40!
         Me.lblIssueTime.Height = 0.2!
         Me.lblDeliveryDate.Name = "lblDeliveryDate"
         Me.lblDeliveryDate.Left = 2.50!
-        Me.lblDeliveryDate.Top = 3.08!
+        Me.lblDeliveryDate.Top = 3.30!
         Me.lblDeliveryDate.Width = 2.40!
         Me.lblDeliveryDate.Height = 0.2!
-        Me.lblNote.Name = "lblNote"
-        Me.lblNote.Left = 5.00!
-        Me.lblNote.Top = 3.08!
-        Me.lblNote.Width = 2.40!
-        Me.lblNote.Height = 0.2!
-        Me.lblSubtitle.Name = "lblSubtitle"
-        Me.lblSubtitle.Left = 0.00!
-        Me.lblSubtitle.Top = 3.30!
-        Me.lblSubtitle.Width = 2.40!
-        Me.lblSubtitle.Height = 0.2!
         '
         'DetailSection
         '
-        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtTax, Me.txtAmount, Me.txtLineNo, Me.txtDescription, Me.txtQuantity, Me.txtUnitPrice, Me.txtUnit})
+        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtLineNo, Me.txtDescription, Me.txtQuantity, Me.txtUnitPrice, Me.txtTax, Me.txtAmount, Me.txtUnit})
         Me.DetailSection.Height = 0.66!
         Me.DetailSection.Name = "DetailSection"
-        Me.txtTax.Name = "txtTax"
-        Me.txtTax.Left = 0.00!
-        Me.txtTax.Top = 0.00!
-        Me.txtTax.Width = 2.40!
-        Me.txtTax.Height = 0.2!
-        Me.txtAmount.Name = "txtAmount"
-        Me.txtAmount.Left = 2.50!
-        Me.txtAmount.Top = 0.00!
-        Me.txtAmount.Width = 2.40!
-        Me.txtAmount.Height = 0.2!
         Me.txtLineNo.Name = "txtLineNo"
-        Me.txtLineNo.Left = 5.00!
+        Me.txtLineNo.Left = 0.00!
         Me.txtLineNo.Top = 0.00!
         Me.txtLineNo.Width = 2.40!
         Me.txtLineNo.Height = 0.2!
         Me.txtDescription.Name = "txtDescription"
-        Me.txtDescription.Left = 0.00!
-        Me.txtDescription.Top = 0.22!
+        Me.txtDescription.Left = 2.50!
+        Me.txtDescription.Top = 0.00!
         Me.txtDescription.Width = 2.40!
         Me.txtDescription.Height = 0.2!
         Me.txtQuantity.Name = "txtQuantity"
-        Me.txtQuantity.Left = 2.50!
-        Me.txtQuantity.Top = 0.22!
+        Me.txtQuantity.Left = 5.00!
+        Me.txtQuantity.Top = 0.00!
         Me.txtQuantity.Width = 2.40!
         Me.txtQuantity.Height = 0.2!
         Me.txtUnitPrice.Name = "txtUnitPrice"
-        Me.txtUnitPrice.Left = 5.00!
+        Me.txtUnitPrice.Left = 0.00!
         Me.txtUnitPrice.Top = 0.22!
         Me.txtUnitPrice.Width = 2.40!
         Me.txtUnitPrice.Height = 0.2!
+        Me.txtTax.Name = "txtTax"
+        Me.txtTax.Left = 2.50!
+        Me.txtTax.Top = 0.22!
+        Me.txtTax.Width = 2.40!
+        Me.txtTax.Height = 0.2!
+        Me.txtAmount.Name = "txtAmount"
+        Me.txtAmount.Left = 5.00!
+        Me.txtAmount.Top = 0.22!
+        Me.txtAmount.Width = 2.40!
+        Me.txtAmount.Height = 0.2!
         Me.txtUnit.Name = "txtUnit"
         Me.txtUnit.Left = 0.00!
         Me.txtUnit.Top = 0.44!
@@ -421,74 +428,74 @@ Partial Public Class arReceiptTaxA409
         '
         '_footerSection
         '
-        Me._footerSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblPaymentDetails, Me.txtFooterNote, Me.txtInvoiceNumber, Me.txtTotalAmount, Me.txtDiscountAmount, Me.txtNetAmount, Me.txtTaxAmount, Me.txtOtherTax, Me.txtGrandTotal, Me.txtAmountInWords, Me.lblDiscountCaption, Me.lblSignature, Me.lblTaxNumber})
+        Me._footerSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtInvoiceNumber, Me.txtTotalAmount, Me.txtDiscountAmount, Me.txtNetAmount, Me.txtTaxAmount, Me.txtOtherTax, Me.txtGrandTotal, Me.txtAmountInWords, Me.txtFooterNote, Me.lblDiscountCaption, Me.lblSignature, Me.lblTaxNumber, Me.lblPaymentDetails})
         Me._footerSection.Height = 1.10!
         Me._footerSection.Name = "_footerSection"
-        Me.lblPaymentDetails.Name = "lblPaymentDetails"
-        Me.lblPaymentDetails.Left = 0.00!
-        Me.lblPaymentDetails.Top = 0.00!
-        Me.lblPaymentDetails.Width = 2.40!
-        Me.lblPaymentDetails.Height = 0.2!
-        Me.txtFooterNote.Name = "txtFooterNote"
-        Me.txtFooterNote.Left = 2.50!
-        Me.txtFooterNote.Top = 0.00!
-        Me.txtFooterNote.Width = 2.40!
-        Me.txtFooterNote.Height = 0.2!
         Me.txtInvoiceNumber.Name = "txtInvoiceNumber"
-        Me.txtInvoiceNumber.Left = 5.00!
+        Me.txtInvoiceNumber.Left = 0.00!
         Me.txtInvoiceNumber.Top = 0.00!
         Me.txtInvoiceNumber.Width = 2.40!
         Me.txtInvoiceNumber.Height = 0.2!
         Me.txtTotalAmount.Name = "txtTotalAmount"
-        Me.txtTotalAmount.Left = 0.00!
-        Me.txtTotalAmount.Top = 0.22!
+        Me.txtTotalAmount.Left = 2.50!
+        Me.txtTotalAmount.Top = 0.00!
         Me.txtTotalAmount.Width = 2.40!
         Me.txtTotalAmount.Height = 0.2!
         Me.txtDiscountAmount.Name = "txtDiscountAmount"
-        Me.txtDiscountAmount.Left = 2.50!
-        Me.txtDiscountAmount.Top = 0.22!
+        Me.txtDiscountAmount.Left = 5.00!
+        Me.txtDiscountAmount.Top = 0.00!
         Me.txtDiscountAmount.Width = 2.40!
         Me.txtDiscountAmount.Height = 0.2!
         Me.txtNetAmount.Name = "txtNetAmount"
-        Me.txtNetAmount.Left = 5.00!
+        Me.txtNetAmount.Left = 0.00!
         Me.txtNetAmount.Top = 0.22!
         Me.txtNetAmount.Width = 2.40!
         Me.txtNetAmount.Height = 0.2!
         Me.txtTaxAmount.Name = "txtTaxAmount"
-        Me.txtTaxAmount.Left = 0.00!
-        Me.txtTaxAmount.Top = 0.44!
+        Me.txtTaxAmount.Left = 2.50!
+        Me.txtTaxAmount.Top = 0.22!
         Me.txtTaxAmount.Width = 2.40!
         Me.txtTaxAmount.Height = 0.2!
         Me.txtOtherTax.Name = "txtOtherTax"
-        Me.txtOtherTax.Left = 2.50!
-        Me.txtOtherTax.Top = 0.44!
+        Me.txtOtherTax.Left = 5.00!
+        Me.txtOtherTax.Top = 0.22!
         Me.txtOtherTax.Width = 2.40!
         Me.txtOtherTax.Height = 0.2!
         Me.txtGrandTotal.Name = "txtGrandTotal"
-        Me.txtGrandTotal.Left = 5.00!
+        Me.txtGrandTotal.Left = 0.00!
         Me.txtGrandTotal.Top = 0.44!
         Me.txtGrandTotal.Width = 2.40!
         Me.txtGrandTotal.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 0.00!
-        Me.txtAmountInWords.Top = 0.66!
+        Me.txtAmountInWords.Left = 2.50!
+        Me.txtAmountInWords.Top = 0.44!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
+        Me.txtFooterNote.Name = "txtFooterNote"
+        Me.txtFooterNote.Left = 5.00!
+        Me.txtFooterNote.Top = 0.44!
+        Me.txtFooterNote.Width = 2.40!
+        Me.txtFooterNote.Height = 0.2!
         Me.lblDiscountCaption.Name = "lblDiscountCaption"
-        Me.lblDiscountCaption.Left = 2.50!
+        Me.lblDiscountCaption.Left = 0.00!
         Me.lblDiscountCaption.Top = 0.66!
         Me.lblDiscountCaption.Width = 2.40!
         Me.lblDiscountCaption.Height = 0.2!
         Me.lblSignature.Name = "lblSignature"
-        Me.lblSignature.Left = 5.00!
+        Me.lblSignature.Left = 2.50!
         Me.lblSignature.Top = 0.66!
         Me.lblSignature.Width = 2.40!
         Me.lblSignature.Height = 0.2!
         Me.lblTaxNumber.Name = "lblTaxNumber"
-        Me.lblTaxNumber.Left = 0.00!
-        Me.lblTaxNumber.Top = 0.88!
+        Me.lblTaxNumber.Left = 5.00!
+        Me.lblTaxNumber.Top = 0.66!
         Me.lblTaxNumber.Width = 2.40!
         Me.lblTaxNumber.Height = 0.2!
+        Me.lblPaymentDetails.Name = "lblPaymentDetails"
+        Me.lblPaymentDetails.Left = 0.00!
+        Me.lblPaymentDetails.Top = 0.88!
+        Me.lblPaymentDetails.Width = 2.40!
+        Me.lblPaymentDetails.Height = 0.2!
         Me.Sections.Add(Me.HeaderSection)
         Me.Sections.Add(Me.DetailSection)
         Me.Sections.Add(Me._footerSection)

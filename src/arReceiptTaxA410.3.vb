@@ -27,7 +27,7 @@ Partial Public Class arReceiptTaxA410
             If BoolConverter.Apply(objDetail._chkPrintMoney) Then
                 ProtectedSelfHolder040.Apply(Me.txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail._grandTotalTextBox)), StringTable2.GetString(9062)))
                 ProtectedSelfHolder040.Apply(Me.txtDiscount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail._discountTextBox)), StringTable2.GetString(9062)))
-                TextSetter.Apply(Me.txtCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(objDetail._cmbCustomer), StringTable2.GetString(10647)))
+                TextSetter.Apply(Me.txtCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(objDetail.CustomerComboBox), StringTable2.GetString(10647)))
                 ProtectedSelfHolder040.Apply(Me.txtTax, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail._vatTextBox)), StringTable2.GetString(9062)))
                 ProtectedSelfHolder040.Apply(Me.txtAdditions, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtAdditionsValue)), StringTable2.GetString(9062)))
                 If ReceiptHolder.Apply(objDetail._paymentTypeComboBox) = ResourceReader.ReadInt32(277284) Then
@@ -56,7 +56,7 @@ Partial Public Class arReceiptTaxA410
                 ' the customer line is still filled.
                 ProtectedSelfHolder040.Apply(Me.txtTotal, Holder045.Apply(objDetail.txtEmptyValue))
                 ProtectedSelfHolder040.Apply(Me.txtDiscount, Holder045.Apply(objDetail.txtEmptyValue))
-                TextSetter.Apply(Me.txtCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(objDetail._cmbCustomer), StringTable2.GetString(10647)))
+                TextSetter.Apply(Me.txtCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(objDetail.CustomerComboBox), StringTable2.GetString(10647)))
                 ProtectedSelfHolder040.Apply(Me.txtTax, Holder045.Apply(objDetail.txtEmptyValue))
                 ProtectedSelfHolder040.Apply(Me.txtAdditions, Holder045.Apply(objDetail.txtEmptyValue))
                 ProtectedSelfHolder040.Apply(Me.txtNet, Holder045.Apply(objDetail.txtEmptyValue))
@@ -79,8 +79,8 @@ Partial Public Class arReceiptTaxA410
             If RecordStore.Product.ShowHeaderNote Then
                 ' The header note is filled only when ShowHeaderNote is set and the check of
                 ' HeaderNote against an empty string passes.
-                If If(SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.HeaderNote), "", ResourceReader.ReadInt32(277304) <> 0) = ResourceReader.ReadInt32(277308), 1, 0) = ResourceReader.ReadInt32(277312) Then
-                    TextSetter.Apply(Me.lblHeaderNote, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Product.HeaderNote, StringTable2.GetString(24774)))
+                If If(SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.HeaderText2), "", ResourceReader.ReadInt32(277304) <> 0) = ResourceReader.ReadInt32(277308), 1, 0) = ResourceReader.ReadInt32(277312) Then
+                    TextSetter.Apply(Me.lblHeaderNote, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Product.HeaderText2, StringTable2.GetString(24774)))
                     Holder0452.Apply(Me.lblHeaderNote, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(277316)))
                 End If
             End If

@@ -132,7 +132,7 @@ Partial Public Class arReceiptTaxA410
         ' When the trade-name check passes, the company line is built from five parts: an
         ' empty lead, the company name, a separator, the trade name and a closing text.
         ' Otherwise only the company name is used.
-        check = If(SlotHolder106.Apply(RecordStore.Defaults.TradeName, "", ResourceReader.ReadInt32(277436) <> 0) = ResourceReader.ReadInt32(277440), 1, 0) = ResourceReader.ReadInt32(277444)
+        check = If(SlotHolder106.Apply(RecordStore.Product.TradeName, "", ResourceReader.ReadInt32(277436) <> 0) = ResourceReader.ReadInt32(277440), 1, 0) = ResourceReader.ReadInt32(277444)
         If check Then
             Dim companyNameBox As DataDynamics.ActiveReports.TextBox = txtCompanyName
             ' The array size and each slot index are read as separate stored values, so they
@@ -140,46 +140,46 @@ Partial Public Class arReceiptTaxA410
             ' left unwritten stays Nothing when passed to SharedHolder031.
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(277448))
             parts(ResourceReader.ReadInt32(277452)) = ""
-            parts(ResourceReader.ReadInt32(277456)) = SelfHolder042.Apply(RecordStore.Defaults.CompanyName)
+            parts(ResourceReader.ReadInt32(277456)) = SelfHolder042.Apply(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(277460)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(277464)) = RecordStore.Defaults.TradeName
+            parts(ResourceReader.ReadInt32(277464)) = RecordStore.Product.TradeName
             parts(ResourceReader.ReadInt32(277468)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(companyNameBox, SharedHolder031.Apply(parts))
         Else
-            ProtectedSelfHolder040.Invoke(txtCompanyName, DayHolder.Apply("", SelfHolder042.Apply(RecordStore.Defaults.CompanyName)))
+            ProtectedSelfHolder040.Invoke(txtCompanyName, DayHolder.Apply("", SelfHolder042.Apply(RecordStore.Product.CompanyName)))
         End If
 
         ' phoneText starts empty and stays empty when none of the phone and fax cases below
         ' matches.
         phoneText = String.Empty
-        check = If(RecordStore.Defaults.AltAddressFormat, 1, 0) = ResourceReader.ReadInt32(277472)
+        check = If(RecordStore.Product.AltAddressFormat, 1, 0) = ResourceReader.ReadInt32(277472)
         If check Then
             ' Three cases are tested in order: both phone and fax, phone only, then fax only.
             ' The alternative format uses its own set of labels for these texts.
-            condition = If(SlotHolder106.Apply(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(277476) <> 0) = ResourceReader.ReadInt32(277480), 1, 0) = ResourceReader.ReadInt32(277484) And If(SlotHolder106.Apply(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(277488) <> 0) = ResourceReader.ReadInt32(277492), 1, 0) = ResourceReader.ReadInt32(277496)
+            condition = If(SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(277476) <> 0) = ResourceReader.ReadInt32(277480), 1, 0) = ResourceReader.ReadInt32(277484) And If(SlotHolder106.Apply(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(277488) <> 0) = ResourceReader.ReadInt32(277492), 1, 0) = ResourceReader.ReadInt32(277496)
             If condition Then
-                phoneText = SharedHolder138.Apply(StringTable2.GetString(295710), RecordStore.Defaults.Phone, StringTable2.GetString(295725), RecordStore.Defaults.Fax)
+                phoneText = SharedHolder138.Apply(StringTable2.GetString(295710), RecordStore.Product.Phone, StringTable2.GetString(295725), RecordStore.Product.Fax)
             Else
-                check = If(SlotHolder106.Apply(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(277500) <> 0) = ResourceReader.ReadInt32(277504), 1, 0) = ResourceReader.ReadInt32(277508) And SlotHolder106.Apply(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(277512) <> 0) = ResourceReader.ReadInt32(277516)
+                check = If(SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(277500) <> 0) = ResourceReader.ReadInt32(277504), 1, 0) = ResourceReader.ReadInt32(277508) And SlotHolder106.Apply(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(277512) <> 0) = ResourceReader.ReadInt32(277516)
                 If check Then
-                    phoneText = DayHolder.Apply(StringTable2.GetString(295710), RecordStore.Defaults.Phone)
+                    phoneText = DayHolder.Apply(StringTable2.GetString(295710), RecordStore.Product.Phone)
                 Else
-                    check = SlotHolder106.Apply(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(277520) <> 0) = ResourceReader.ReadInt32(277524) And If(SlotHolder106.Apply(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(277528) <> 0) = ResourceReader.ReadInt32(277532), 1, 0) = ResourceReader.ReadInt32(277536)
-                    If check Then phoneText = DayHolder.Apply(StringTable2.GetString(295746), RecordStore.Defaults.Fax)
+                    check = SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(277520) <> 0) = ResourceReader.ReadInt32(277524) And If(SlotHolder106.Apply(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(277528) <> 0) = ResourceReader.ReadInt32(277532), 1, 0) = ResourceReader.ReadInt32(277536)
+                    If check Then phoneText = DayHolder.Apply(StringTable2.GetString(295746), RecordStore.Product.Fax)
                 End If
             End If
         Else
             ' The same three cases as above, using the standard labels.
-            check = If(SlotHolder106.Apply(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(277540) <> 0) = ResourceReader.ReadInt32(277544), 1, 0) = ResourceReader.ReadInt32(277548) And If(SlotHolder106.Apply(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(277552) <> 0) = ResourceReader.ReadInt32(277556), 1, 0) = ResourceReader.ReadInt32(277560)
+            check = If(SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(277540) <> 0) = ResourceReader.ReadInt32(277544), 1, 0) = ResourceReader.ReadInt32(277548) And If(SlotHolder106.Apply(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(277552) <> 0) = ResourceReader.ReadInt32(277556), 1, 0) = ResourceReader.ReadInt32(277560)
             If check Then
-                phoneText = SharedHolder138.Apply(StringTable2.GetString(295765), RecordStore.Defaults.Phone, StringTable2.GetString(295780), RecordStore.Defaults.Fax)
+                phoneText = SharedHolder138.Apply(StringTable2.GetString(295765), RecordStore.Product.Phone, StringTable2.GetString(295780), RecordStore.Product.Fax)
             Else
-                check = If(SlotHolder106.Apply(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(277564) <> 0) = ResourceReader.ReadInt32(277568), 1, 0) = ResourceReader.ReadInt32(277572) And SlotHolder106.Apply(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(277576) <> 0) = ResourceReader.ReadInt32(277580)
+                check = If(SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(277564) <> 0) = ResourceReader.ReadInt32(277568), 1, 0) = ResourceReader.ReadInt32(277572) And SlotHolder106.Apply(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(277576) <> 0) = ResourceReader.ReadInt32(277580)
                 If check Then
-                    phoneText = DayHolder.Apply(StringTable2.GetString(295765), RecordStore.Defaults.Phone)
+                    phoneText = DayHolder.Apply(StringTable2.GetString(295765), RecordStore.Product.Phone)
                 Else
-                    check = SlotHolder106.Apply(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(277584) <> 0) = ResourceReader.ReadInt32(277588) And If(SlotHolder106.Apply(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(277592) <> 0) = ResourceReader.ReadInt32(277596), 1, 0) = ResourceReader.ReadInt32(277600)
-                    If check Then phoneText = DayHolder.Apply(StringTable2.GetString(295797), RecordStore.Defaults.Fax)
+                    check = SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(277584) <> 0) = ResourceReader.ReadInt32(277588) And If(SlotHolder106.Apply(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(277592) <> 0) = ResourceReader.ReadInt32(277596), 1, 0) = ResourceReader.ReadInt32(277600)
+                    If check Then phoneText = DayHolder.Apply(StringTable2.GetString(295797), RecordStore.Product.Fax)
                 End If
             End If
         End If
@@ -187,39 +187,39 @@ Partial Public Class arReceiptTaxA410
         mailText = String.Empty
         ' Email and website follow the same three cases. The text placed between them is the
         ' same separator that precedes phoneText in the address.
-        check = If(SlotHolder106.Apply(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(277604) <> 0) = ResourceReader.ReadInt32(277608), 1, 0) = ResourceReader.ReadInt32(277612) And If(SlotHolder106.Apply(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(277616) <> 0) = ResourceReader.ReadInt32(277620), 1, 0) = ResourceReader.ReadInt32(277624)
+        check = If(SlotHolder106.Apply(RecordStore.Product.Email, "", ResourceReader.ReadInt32(277604) <> 0) = ResourceReader.ReadInt32(277608), 1, 0) = ResourceReader.ReadInt32(277612) And If(SlotHolder106.Apply(RecordStore.Product.Website, "", ResourceReader.ReadInt32(277616) <> 0) = ResourceReader.ReadInt32(277620), 1, 0) = ResourceReader.ReadInt32(277624)
         If check Then
-            mailText = SharedHolder138.Apply("", RecordStore.Defaults.Email, StringTable2.GetString(130359), RecordStore.Defaults.Website)
+            mailText = SharedHolder138.Apply("", RecordStore.Product.Email, StringTable2.GetString(130359), RecordStore.Product.Website)
         Else
-            check = If(SlotHolder106.Apply(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(277628) <> 0) = ResourceReader.ReadInt32(277632), 1, 0) = ResourceReader.ReadInt32(277636) And SlotHolder106.Apply(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(277640) <> 0) = ResourceReader.ReadInt32(277644)
+            check = If(SlotHolder106.Apply(RecordStore.Product.Email, "", ResourceReader.ReadInt32(277628) <> 0) = ResourceReader.ReadInt32(277632), 1, 0) = ResourceReader.ReadInt32(277636) And SlotHolder106.Apply(RecordStore.Product.Website, "", ResourceReader.ReadInt32(277640) <> 0) = ResourceReader.ReadInt32(277644)
             If check Then
-                mailText = DayHolder.Apply("", RecordStore.Defaults.Email)
+                mailText = DayHolder.Apply("", RecordStore.Product.Email)
             Else
-                check = SlotHolder106.Apply(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(277648) <> 0) = ResourceReader.ReadInt32(277652) And If(SlotHolder106.Apply(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(277656) <> 0) = ResourceReader.ReadInt32(277660), 1, 0) = ResourceReader.ReadInt32(277664)
-                If check Then mailText = DayHolder.Apply("", RecordStore.Defaults.Website)
+                check = SlotHolder106.Apply(RecordStore.Product.Email, "", ResourceReader.ReadInt32(277648) <> 0) = ResourceReader.ReadInt32(277652) And If(SlotHolder106.Apply(RecordStore.Product.Website, "", ResourceReader.ReadInt32(277656) <> 0) = ResourceReader.ReadInt32(277660), 1, 0) = ResourceReader.ReadInt32(277664)
+                If check Then mailText = DayHolder.Apply("", RecordStore.Product.Website)
             End If
         End If
 
-        check = If(RecordStore.Defaults.AltAddressFormat, 1, 0) = ResourceReader.ReadInt32(277668)
+        check = If(RecordStore.Product.AltAddressFormat, 1, 0) = ResourceReader.ReadInt32(277668)
         If check Then
             ' In the alternative format, the town compared against a fixed text picks one of
             ' two address layouts. They differ in the separators between the parts and in
             ' whether the street address goes through SelfHolder042. phoneText must already be
             ' built at this point, because it is the last part of every layout.
-            condition = SlotHolder106.Apply(SelfHolder042.Apply(RecordStore.Defaults.Town), StringTable2.GetString(109006), ResourceReader.ReadInt32(277672) <> 0) = ResourceReader.ReadInt32(277676)
+            condition = SlotHolder106.Apply(SelfHolder042.Apply(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(277672) <> 0) = ResourceReader.ReadInt32(277676)
             If condition Then
                 Dim addressBox As DataDynamics.ActiveReports.TextBox = txtCompanyAddress
                 ' The same size and index rule applies to the address parts here and in the
                 ' two layouts below.
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(277680))
                 parts(ResourceReader.ReadInt32(277684)) = ""
-                parts(ResourceReader.ReadInt32(277688)) = RecordStore.Defaults.Address
+                parts(ResourceReader.ReadInt32(277688)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(277692)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(277696)) = SelfHolder042.Apply(RecordStore.Defaults.PostalCode)
+                parts(ResourceReader.ReadInt32(277696)) = SelfHolder042.Apply(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(277700)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(277704)) = SelfHolder042.Apply(RecordStore.Defaults.Town)
+                parts(ResourceReader.ReadInt32(277704)) = SelfHolder042.Apply(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(277708)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(277712)) = SelfHolder042.Apply(RecordStore.Defaults.Province)
+                parts(ResourceReader.ReadInt32(277712)) = SelfHolder042.Apply(RecordStore.Product.Provincia)
                 parts(ResourceReader.ReadInt32(277716)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(277720)) = phoneText
                 ProtectedSelfHolder040.Invoke(addressBox, SharedHolder031.Apply(parts))
@@ -227,13 +227,13 @@ Partial Public Class arReceiptTaxA410
                 Dim addressBox As DataDynamics.ActiveReports.TextBox = txtCompanyAddress
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(277724))
                 parts(ResourceReader.ReadInt32(277728)) = ""
-                parts(ResourceReader.ReadInt32(277732)) = SelfHolder042.Apply(RecordStore.Defaults.Address)
+                parts(ResourceReader.ReadInt32(277732)) = SelfHolder042.Apply(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(277736)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(277740)) = SelfHolder042.Apply(RecordStore.Defaults.PostalCode)
+                parts(ResourceReader.ReadInt32(277740)) = SelfHolder042.Apply(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(277744)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(277748)) = SelfHolder042.Apply(RecordStore.Defaults.Town)
+                parts(ResourceReader.ReadInt32(277748)) = SelfHolder042.Apply(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(277752)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(277756)) = SelfHolder042.Apply(RecordStore.Defaults.Province)
+                parts(ResourceReader.ReadInt32(277756)) = SelfHolder042.Apply(RecordStore.Product.Provincia)
                 parts(ResourceReader.ReadInt32(277760)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(277764)) = phoneText
                 ProtectedSelfHolder040.Invoke(addressBox, SharedHolder031.Apply(parts))
@@ -242,13 +242,13 @@ Partial Public Class arReceiptTaxA410
             Dim addressBox As DataDynamics.ActiveReports.TextBox = txtCompanyAddress
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(277768))
             parts(ResourceReader.ReadInt32(277772)) = ""
-            parts(ResourceReader.ReadInt32(277776)) = RecordStore.Defaults.Address
+            parts(ResourceReader.ReadInt32(277776)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(277780)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(277784)) = SelfHolder042.Apply(RecordStore.Defaults.PostalCode)
+            parts(ResourceReader.ReadInt32(277784)) = SelfHolder042.Apply(RecordStore.Product.PostalCode)
             parts(ResourceReader.ReadInt32(277788)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(277792)) = SelfHolder042.Apply(RecordStore.Defaults.Town)
+            parts(ResourceReader.ReadInt32(277792)) = SelfHolder042.Apply(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(277796)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(277800)) = SelfHolder042.Apply(RecordStore.Defaults.Province)
+            parts(ResourceReader.ReadInt32(277800)) = SelfHolder042.Apply(RecordStore.Product.Provincia)
             parts(ResourceReader.ReadInt32(277804)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(277808)) = phoneText
             ProtectedSelfHolder040.Invoke(addressBox, SharedHolder031.Apply(parts))
@@ -257,9 +257,9 @@ Partial Public Class arReceiptTaxA410
         ' The mail line is appended to txtCompanyAddress only when the email or the website
         ' passes its check. This step must run after the address text has been set above,
         ' because it reads that text back first.
-        check = If(SlotHolder106.Apply(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(277812) <> 0) = ResourceReader.ReadInt32(277816), 1, 0) = ResourceReader.ReadInt32(277820) Or If(SlotHolder106.Apply(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(277824) <> 0) = ResourceReader.ReadInt32(277828), 1, 0) = ResourceReader.ReadInt32(277832)
+        check = If(SlotHolder106.Apply(RecordStore.Product.Email, "", ResourceReader.ReadInt32(277812) <> 0) = ResourceReader.ReadInt32(277816), 1, 0) = ResourceReader.ReadInt32(277820) Or If(SlotHolder106.Apply(RecordStore.Product.Website, "", ResourceReader.ReadInt32(277824) <> 0) = ResourceReader.ReadInt32(277828), 1, 0) = ResourceReader.ReadInt32(277832)
         If check Then ProtectedSelfHolder040.Invoke(txtCompanyAddress, InstanceHolder095.Apply(TextConverter.Invoke(txtCompanyAddress), StringTable2.GetString(130359), mailText))
-        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Apply("", RecordStore.Defaults.TaxId))
+        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Apply("", RecordStore.Product.TaxNumber))
 
         ' Every field below reads from this one form reference, so all of the values come from
         ' the same screen object.

@@ -131,9 +131,6 @@ Partial Public Class arReceiptTaxA410
         End If
         MyBase.Dispose(disposing)
     End Sub
-    Friend WithEvents txtAmount As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents txtPrice As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtField01 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtField02 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtField03 As DataDynamics.ActiveReports.TextBox
@@ -158,12 +155,14 @@ Partial Public Class arReceiptTaxA410
     Friend WithEvents txtLineNo As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtDescription As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtRate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtPrice As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtDetailNote As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtUnit As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCaption As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblHeader As DataDynamics.ActiveReports.Label
     Friend WithEvents txtReceiptNo As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents txtTaxNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTotal As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtDiscount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtNet As DataDynamics.ActiveReports.TextBox
@@ -171,13 +170,19 @@ Partial Public Class arReceiptTaxA410
     Friend WithEvents txtAdditions As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPaid As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPaidInWords As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTaxNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtNotes As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCustomer As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtAmountPaid As DataDynamics.ActiveReports.TextBox
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents lblCopy As DataDynamics.ActiveReports.Label
     Friend WithEvents lblHeaderNote As DataDynamics.ActiveReports.Label
     Friend WithEvents lblFooter As DataDynamics.ActiveReports.Label
     Friend WithEvents lblPaymentInfo As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtReference As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDocumentTitle As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblRectified As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtCustomerName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompanyAddress As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblCompanyData As DataDynamics.ActiveReports.Label
@@ -188,6 +193,7 @@ Partial Public Class arReceiptTaxA410
     Friend WithEvents txtPaymentMethod As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtConcept As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAmountText As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtConceptDetail As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPayer As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPayerId As DataDynamics.ActiveReports.TextBox
@@ -195,8 +201,6 @@ Partial Public Class arReceiptTaxA410
     Friend WithEvents txtIssueDate As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblDueDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblIssueDate As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblRectified As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtCustomerName As DataDynamics.ActiveReports.TextBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -229,6 +233,9 @@ Partial Public Class arReceiptTaxA410
         Me.lblHeader = New DataDynamics.ActiveReports.Label()
         Me.txtNotes = New DataDynamics.ActiveReports.TextBox()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
+        Me.txtDocumentTitle = New DataDynamics.ActiveReports.TextBox()
+        Me.lblRectified = New DataDynamics.ActiveReports.Label()
+        Me.txtCustomerName = New DataDynamics.ActiveReports.TextBox()
         Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
         Me.txtCompanyAddress = New DataDynamics.ActiveReports.TextBox()
         Me.lblCompanyData = New DataDynamics.ActiveReports.Label()
@@ -239,6 +246,7 @@ Partial Public Class arReceiptTaxA410
         Me.txtPaymentMethod = New DataDynamics.ActiveReports.TextBox()
         Me.txtConcept = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmountText = New DataDynamics.ActiveReports.TextBox()
+        Me.txtAmountInWords = New DataDynamics.ActiveReports.TextBox()
         Me.txtConceptDetail = New DataDynamics.ActiveReports.TextBox()
         Me.txtPayer = New DataDynamics.ActiveReports.TextBox()
         Me.txtPayerId = New DataDynamics.ActiveReports.TextBox()
@@ -246,17 +254,14 @@ Partial Public Class arReceiptTaxA410
         Me.txtIssueDate = New DataDynamics.ActiveReports.TextBox()
         Me.lblDueDate = New DataDynamics.ActiveReports.Label()
         Me.lblIssueDate = New DataDynamics.ActiveReports.Label()
-        Me.lblRectified = New DataDynamics.ActiveReports.Label()
-        Me.txtCustomerName = New DataDynamics.ActiveReports.TextBox()
-        Me.txtAmount = New DataDynamics.ActiveReports.TextBox()
-        Me.txtQuantity = New DataDynamics.ActiveReports.TextBox()
-        Me.txtPrice = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineNo = New DataDynamics.ActiveReports.TextBox()
         Me.txtDescription = New DataDynamics.ActiveReports.TextBox()
         Me.txtRate = New DataDynamics.ActiveReports.TextBox()
+        Me.txtQuantity = New DataDynamics.ActiveReports.TextBox()
+        Me.txtPrice = New DataDynamics.ActiveReports.TextBox()
+        Me.txtAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtUnit = New DataDynamics.ActiveReports.TextBox()
         Me.txtReceiptNo = New DataDynamics.ActiveReports.TextBox()
-        Me.txtTaxNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtTotal = New DataDynamics.ActiveReports.TextBox()
         Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
         Me.txtNet = New DataDynamics.ActiveReports.TextBox()
@@ -264,16 +269,19 @@ Partial Public Class arReceiptTaxA410
         Me.txtAdditions = New DataDynamics.ActiveReports.TextBox()
         Me.txtPaid = New DataDynamics.ActiveReports.TextBox()
         Me.txtPaidInWords = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTaxNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtCustomer = New DataDynamics.ActiveReports.TextBox()
+        Me.txtAmountPaid = New DataDynamics.ActiveReports.TextBox()
         Me.lblCopy = New DataDynamics.ActiveReports.Label()
         Me.lblHeaderNote = New DataDynamics.ActiveReports.Label()
         Me.lblFooter = New DataDynamics.ActiveReports.Label()
         Me.lblPaymentInfo = New DataDynamics.ActiveReports.Label()
+        Me.txtReference = New DataDynamics.ActiveReports.TextBox()
         '
         'PageHeaderSection
         '
-        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtField01, Me.txtField02, Me.txtField03, Me.txtField04, Me.txtField05, Me.txtField06, Me.txtField07, Me.txtField08, Me.txtField09, Me.txtField10, Me.txtField11, Me.txtField12, Me.txtField13, Me.txtField14, Me.txtField15, Me.txtField16, Me.txtField17, Me.txtField18, Me.txtField19, Me.txtField20, Me.txtField21, Me.txtDetailNote, Me.txtCaption, Me.lblHeader, Me.txtNotes, Me.picLogo, Me.txtCompanyName, Me.txtCompanyAddress, Me.lblCompanyData, Me.txtCompanyTaxId, Me.txtNumber, Me.barNumber, Me.txtRectifiedNumber, Me.txtPaymentMethod, Me.txtConcept, Me.txtAmountText, Me.txtConceptDetail, Me.txtPayer, Me.txtPayerId, Me.txtDueDate, Me.txtIssueDate, Me.lblDueDate, Me.lblIssueDate, Me.lblRectified, Me.txtCustomerName})
-        Me.PageHeaderSection.Height = 3.30!
+        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtField01, Me.txtField02, Me.txtField03, Me.txtField04, Me.txtField05, Me.txtField06, Me.txtField07, Me.txtField08, Me.txtField09, Me.txtField10, Me.txtField11, Me.txtField12, Me.txtField13, Me.txtField14, Me.txtField15, Me.txtField16, Me.txtField17, Me.txtField18, Me.txtField19, Me.txtField20, Me.txtField21, Me.txtDetailNote, Me.txtCaption, Me.lblHeader, Me.txtNotes, Me.picLogo, Me.txtDocumentTitle, Me.lblRectified, Me.txtCustomerName, Me.txtCompanyName, Me.txtCompanyAddress, Me.lblCompanyData, Me.txtCompanyTaxId, Me.txtNumber, Me.barNumber, Me.txtRectifiedNumber, Me.txtPaymentMethod, Me.txtConcept, Me.txtAmountText, Me.txtAmountInWords, Me.txtConceptDetail, Me.txtPayer, Me.txtPayerId, Me.txtDueDate, Me.txtIssueDate, Me.lblDueDate, Me.lblIssueDate})
+        Me.PageHeaderSection.Height = 3.52!
         Me.PageHeaderSection.Name = "PageHeaderSection"
         Me.txtField01.Name = "txtField01"
         Me.txtField01.Left = 0.00!
@@ -405,137 +413,147 @@ Partial Public Class arReceiptTaxA410
         Me.picLogo.Top = 1.76!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
+        Me.txtDocumentTitle.Name = "txtDocumentTitle"
+        Me.txtDocumentTitle.Left = 5.00!
+        Me.txtDocumentTitle.Top = 1.76!
+        Me.txtDocumentTitle.Width = 2.40!
+        Me.txtDocumentTitle.Height = 0.2!
+        Me.lblRectified.Name = "lblRectified"
+        Me.lblRectified.Left = 0.00!
+        Me.lblRectified.Top = 1.98!
+        Me.lblRectified.Width = 2.40!
+        Me.lblRectified.Height = 0.2!
+        Me.txtCustomerName.Name = "txtCustomerName"
+        Me.txtCustomerName.Left = 2.50!
+        Me.txtCustomerName.Top = 1.98!
+        Me.txtCustomerName.Width = 2.40!
+        Me.txtCustomerName.Height = 0.2!
         Me.txtCompanyName.Name = "txtCompanyName"
         Me.txtCompanyName.Left = 5.00!
-        Me.txtCompanyName.Top = 1.76!
+        Me.txtCompanyName.Top = 1.98!
         Me.txtCompanyName.Width = 2.40!
         Me.txtCompanyName.Height = 0.2!
         Me.txtCompanyAddress.Name = "txtCompanyAddress"
         Me.txtCompanyAddress.Left = 0.00!
-        Me.txtCompanyAddress.Top = 1.98!
+        Me.txtCompanyAddress.Top = 2.20!
         Me.txtCompanyAddress.Width = 2.40!
         Me.txtCompanyAddress.Height = 0.2!
         Me.lblCompanyData.Name = "lblCompanyData"
         Me.lblCompanyData.Left = 2.50!
-        Me.lblCompanyData.Top = 1.98!
+        Me.lblCompanyData.Top = 2.20!
         Me.lblCompanyData.Width = 2.40!
         Me.lblCompanyData.Height = 0.2!
         Me.txtCompanyTaxId.Name = "txtCompanyTaxId"
         Me.txtCompanyTaxId.Left = 5.00!
-        Me.txtCompanyTaxId.Top = 1.98!
+        Me.txtCompanyTaxId.Top = 2.20!
         Me.txtCompanyTaxId.Width = 2.40!
         Me.txtCompanyTaxId.Height = 0.2!
         Me.txtNumber.Name = "txtNumber"
         Me.txtNumber.Left = 0.00!
-        Me.txtNumber.Top = 2.20!
+        Me.txtNumber.Top = 2.42!
         Me.txtNumber.Width = 2.40!
         Me.txtNumber.Height = 0.2!
         Me.barNumber.Name = "barNumber"
         Me.barNumber.Left = 2.50!
-        Me.barNumber.Top = 2.20!
+        Me.barNumber.Top = 2.42!
         Me.barNumber.Width = 2.40!
         Me.barNumber.Height = 0.2!
         Me.txtRectifiedNumber.Name = "txtRectifiedNumber"
         Me.txtRectifiedNumber.Left = 5.00!
-        Me.txtRectifiedNumber.Top = 2.20!
+        Me.txtRectifiedNumber.Top = 2.42!
         Me.txtRectifiedNumber.Width = 2.40!
         Me.txtRectifiedNumber.Height = 0.2!
         Me.txtPaymentMethod.Name = "txtPaymentMethod"
         Me.txtPaymentMethod.Left = 0.00!
-        Me.txtPaymentMethod.Top = 2.42!
+        Me.txtPaymentMethod.Top = 2.64!
         Me.txtPaymentMethod.Width = 2.40!
         Me.txtPaymentMethod.Height = 0.2!
         Me.txtConcept.Name = "txtConcept"
         Me.txtConcept.Left = 2.50!
-        Me.txtConcept.Top = 2.42!
+        Me.txtConcept.Top = 2.64!
         Me.txtConcept.Width = 2.40!
         Me.txtConcept.Height = 0.2!
         Me.txtAmountText.Name = "txtAmountText"
         Me.txtAmountText.Left = 5.00!
-        Me.txtAmountText.Top = 2.42!
+        Me.txtAmountText.Top = 2.64!
         Me.txtAmountText.Width = 2.40!
         Me.txtAmountText.Height = 0.2!
+        Me.txtAmountInWords.Name = "txtAmountInWords"
+        Me.txtAmountInWords.Left = 0.00!
+        Me.txtAmountInWords.Top = 2.86!
+        Me.txtAmountInWords.Width = 2.40!
+        Me.txtAmountInWords.Height = 0.2!
         Me.txtConceptDetail.Name = "txtConceptDetail"
-        Me.txtConceptDetail.Left = 0.00!
-        Me.txtConceptDetail.Top = 2.64!
+        Me.txtConceptDetail.Left = 2.50!
+        Me.txtConceptDetail.Top = 2.86!
         Me.txtConceptDetail.Width = 2.40!
         Me.txtConceptDetail.Height = 0.2!
         Me.txtPayer.Name = "txtPayer"
-        Me.txtPayer.Left = 2.50!
-        Me.txtPayer.Top = 2.64!
+        Me.txtPayer.Left = 5.00!
+        Me.txtPayer.Top = 2.86!
         Me.txtPayer.Width = 2.40!
         Me.txtPayer.Height = 0.2!
         Me.txtPayerId.Name = "txtPayerId"
-        Me.txtPayerId.Left = 5.00!
-        Me.txtPayerId.Top = 2.64!
+        Me.txtPayerId.Left = 0.00!
+        Me.txtPayerId.Top = 3.08!
         Me.txtPayerId.Width = 2.40!
         Me.txtPayerId.Height = 0.2!
         Me.txtDueDate.Name = "txtDueDate"
-        Me.txtDueDate.Left = 0.00!
-        Me.txtDueDate.Top = 2.86!
+        Me.txtDueDate.Left = 2.50!
+        Me.txtDueDate.Top = 3.08!
         Me.txtDueDate.Width = 2.40!
         Me.txtDueDate.Height = 0.2!
         Me.txtIssueDate.Name = "txtIssueDate"
-        Me.txtIssueDate.Left = 2.50!
-        Me.txtIssueDate.Top = 2.86!
+        Me.txtIssueDate.Left = 5.00!
+        Me.txtIssueDate.Top = 3.08!
         Me.txtIssueDate.Width = 2.40!
         Me.txtIssueDate.Height = 0.2!
         Me.lblDueDate.Name = "lblDueDate"
-        Me.lblDueDate.Left = 5.00!
-        Me.lblDueDate.Top = 2.86!
+        Me.lblDueDate.Left = 0.00!
+        Me.lblDueDate.Top = 3.30!
         Me.lblDueDate.Width = 2.40!
         Me.lblDueDate.Height = 0.2!
         Me.lblIssueDate.Name = "lblIssueDate"
-        Me.lblIssueDate.Left = 0.00!
-        Me.lblIssueDate.Top = 3.08!
+        Me.lblIssueDate.Left = 2.50!
+        Me.lblIssueDate.Top = 3.30!
         Me.lblIssueDate.Width = 2.40!
         Me.lblIssueDate.Height = 0.2!
-        Me.lblRectified.Name = "lblRectified"
-        Me.lblRectified.Left = 2.50!
-        Me.lblRectified.Top = 3.08!
-        Me.lblRectified.Width = 2.40!
-        Me.lblRectified.Height = 0.2!
-        Me.txtCustomerName.Name = "txtCustomerName"
-        Me.txtCustomerName.Left = 5.00!
-        Me.txtCustomerName.Top = 3.08!
-        Me.txtCustomerName.Width = 2.40!
-        Me.txtCustomerName.Height = 0.2!
         '
         'DetailSection
         '
-        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAmount, Me.txtQuantity, Me.txtPrice, Me.txtLineNo, Me.txtDescription, Me.txtRate, Me.txtUnit})
+        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtLineNo, Me.txtDescription, Me.txtRate, Me.txtQuantity, Me.txtPrice, Me.txtAmount, Me.txtUnit})
         Me.DetailSection.Height = 0.66!
         Me.DetailSection.Name = "DetailSection"
-        Me.txtAmount.Name = "txtAmount"
-        Me.txtAmount.Left = 0.00!
-        Me.txtAmount.Top = 0.00!
-        Me.txtAmount.Width = 2.40!
-        Me.txtAmount.Height = 0.2!
-        Me.txtQuantity.Name = "txtQuantity"
-        Me.txtQuantity.Left = 2.50!
-        Me.txtQuantity.Top = 0.00!
-        Me.txtQuantity.Width = 2.40!
-        Me.txtQuantity.Height = 0.2!
-        Me.txtPrice.Name = "txtPrice"
-        Me.txtPrice.Left = 5.00!
-        Me.txtPrice.Top = 0.00!
-        Me.txtPrice.Width = 2.40!
-        Me.txtPrice.Height = 0.2!
         Me.txtLineNo.Name = "txtLineNo"
         Me.txtLineNo.Left = 0.00!
-        Me.txtLineNo.Top = 0.22!
+        Me.txtLineNo.Top = 0.00!
         Me.txtLineNo.Width = 2.40!
         Me.txtLineNo.Height = 0.2!
         Me.txtDescription.Name = "txtDescription"
         Me.txtDescription.Left = 2.50!
-        Me.txtDescription.Top = 0.22!
+        Me.txtDescription.Top = 0.00!
         Me.txtDescription.Width = 2.40!
         Me.txtDescription.Height = 0.2!
         Me.txtRate.Name = "txtRate"
         Me.txtRate.Left = 5.00!
-        Me.txtRate.Top = 0.22!
+        Me.txtRate.Top = 0.00!
         Me.txtRate.Width = 2.40!
         Me.txtRate.Height = 0.2!
+        Me.txtQuantity.Name = "txtQuantity"
+        Me.txtQuantity.Left = 0.00!
+        Me.txtQuantity.Top = 0.22!
+        Me.txtQuantity.Width = 2.40!
+        Me.txtQuantity.Height = 0.2!
+        Me.txtPrice.Name = "txtPrice"
+        Me.txtPrice.Left = 2.50!
+        Me.txtPrice.Top = 0.22!
+        Me.txtPrice.Width = 2.40!
+        Me.txtPrice.Height = 0.2!
+        Me.txtAmount.Name = "txtAmount"
+        Me.txtAmount.Left = 5.00!
+        Me.txtAmount.Top = 0.22!
+        Me.txtAmount.Width = 2.40!
+        Me.txtAmount.Height = 0.2!
         Me.txtUnit.Name = "txtUnit"
         Me.txtUnit.Left = 0.00!
         Me.txtUnit.Top = 0.44!
@@ -544,79 +562,89 @@ Partial Public Class arReceiptTaxA410
         '
         'PageFooter
         '
-        Me.PageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtReceiptNo, Me.txtTaxNumber, Me.txtTotal, Me.txtDiscount, Me.txtNet, Me.txtTax, Me.txtAdditions, Me.txtPaid, Me.txtPaidInWords, Me.txtCustomer, Me.lblCopy, Me.lblHeaderNote, Me.lblFooter, Me.lblPaymentInfo})
-        Me.PageFooter.Height = 1.10!
+        Me.PageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtReceiptNo, Me.txtTotal, Me.txtDiscount, Me.txtNet, Me.txtTax, Me.txtAdditions, Me.txtPaid, Me.txtPaidInWords, Me.txtTaxNumber, Me.txtCustomer, Me.txtAmountPaid, Me.lblCopy, Me.lblHeaderNote, Me.lblFooter, Me.lblPaymentInfo, Me.txtReference})
+        Me.PageFooter.Height = 1.32!
         Me.PageFooter.Name = "PageFooter"
         Me.txtReceiptNo.Name = "txtReceiptNo"
         Me.txtReceiptNo.Left = 0.00!
         Me.txtReceiptNo.Top = 0.00!
         Me.txtReceiptNo.Width = 2.40!
         Me.txtReceiptNo.Height = 0.2!
-        Me.txtTaxNumber.Name = "txtTaxNumber"
-        Me.txtTaxNumber.Left = 2.50!
-        Me.txtTaxNumber.Top = 0.00!
-        Me.txtTaxNumber.Width = 2.40!
-        Me.txtTaxNumber.Height = 0.2!
         Me.txtTotal.Name = "txtTotal"
-        Me.txtTotal.Left = 5.00!
+        Me.txtTotal.Left = 2.50!
         Me.txtTotal.Top = 0.00!
         Me.txtTotal.Width = 2.40!
         Me.txtTotal.Height = 0.2!
         Me.txtDiscount.Name = "txtDiscount"
-        Me.txtDiscount.Left = 0.00!
-        Me.txtDiscount.Top = 0.22!
+        Me.txtDiscount.Left = 5.00!
+        Me.txtDiscount.Top = 0.00!
         Me.txtDiscount.Width = 2.40!
         Me.txtDiscount.Height = 0.2!
         Me.txtNet.Name = "txtNet"
-        Me.txtNet.Left = 2.50!
+        Me.txtNet.Left = 0.00!
         Me.txtNet.Top = 0.22!
         Me.txtNet.Width = 2.40!
         Me.txtNet.Height = 0.2!
         Me.txtTax.Name = "txtTax"
-        Me.txtTax.Left = 5.00!
+        Me.txtTax.Left = 2.50!
         Me.txtTax.Top = 0.22!
         Me.txtTax.Width = 2.40!
         Me.txtTax.Height = 0.2!
         Me.txtAdditions.Name = "txtAdditions"
-        Me.txtAdditions.Left = 0.00!
-        Me.txtAdditions.Top = 0.44!
+        Me.txtAdditions.Left = 5.00!
+        Me.txtAdditions.Top = 0.22!
         Me.txtAdditions.Width = 2.40!
         Me.txtAdditions.Height = 0.2!
         Me.txtPaid.Name = "txtPaid"
-        Me.txtPaid.Left = 2.50!
+        Me.txtPaid.Left = 0.00!
         Me.txtPaid.Top = 0.44!
         Me.txtPaid.Width = 2.40!
         Me.txtPaid.Height = 0.2!
         Me.txtPaidInWords.Name = "txtPaidInWords"
-        Me.txtPaidInWords.Left = 5.00!
+        Me.txtPaidInWords.Left = 2.50!
         Me.txtPaidInWords.Top = 0.44!
         Me.txtPaidInWords.Width = 2.40!
         Me.txtPaidInWords.Height = 0.2!
+        Me.txtTaxNumber.Name = "txtTaxNumber"
+        Me.txtTaxNumber.Left = 5.00!
+        Me.txtTaxNumber.Top = 0.44!
+        Me.txtTaxNumber.Width = 2.40!
+        Me.txtTaxNumber.Height = 0.2!
         Me.txtCustomer.Name = "txtCustomer"
         Me.txtCustomer.Left = 0.00!
         Me.txtCustomer.Top = 0.66!
         Me.txtCustomer.Width = 2.40!
         Me.txtCustomer.Height = 0.2!
+        Me.txtAmountPaid.Name = "txtAmountPaid"
+        Me.txtAmountPaid.Left = 2.50!
+        Me.txtAmountPaid.Top = 0.66!
+        Me.txtAmountPaid.Width = 2.40!
+        Me.txtAmountPaid.Height = 0.2!
         Me.lblCopy.Name = "lblCopy"
-        Me.lblCopy.Left = 2.50!
+        Me.lblCopy.Left = 5.00!
         Me.lblCopy.Top = 0.66!
         Me.lblCopy.Width = 2.40!
         Me.lblCopy.Height = 0.2!
         Me.lblHeaderNote.Name = "lblHeaderNote"
-        Me.lblHeaderNote.Left = 5.00!
-        Me.lblHeaderNote.Top = 0.66!
+        Me.lblHeaderNote.Left = 0.00!
+        Me.lblHeaderNote.Top = 0.88!
         Me.lblHeaderNote.Width = 2.40!
         Me.lblHeaderNote.Height = 0.2!
         Me.lblFooter.Name = "lblFooter"
-        Me.lblFooter.Left = 0.00!
+        Me.lblFooter.Left = 2.50!
         Me.lblFooter.Top = 0.88!
         Me.lblFooter.Width = 2.40!
         Me.lblFooter.Height = 0.2!
         Me.lblPaymentInfo.Name = "lblPaymentInfo"
-        Me.lblPaymentInfo.Left = 2.50!
+        Me.lblPaymentInfo.Left = 5.00!
         Me.lblPaymentInfo.Top = 0.88!
         Me.lblPaymentInfo.Width = 2.40!
         Me.lblPaymentInfo.Height = 0.2!
+        Me.txtReference.Name = "txtReference"
+        Me.txtReference.Left = 0.00!
+        Me.txtReference.Top = 1.10!
+        Me.txtReference.Width = 2.40!
+        Me.txtReference.Height = 0.2!
         Me.Sections.Add(Me.PageHeaderSection)
         Me.Sections.Add(Me.DetailSection)
         Me.Sections.Add(Me.PageFooter)
