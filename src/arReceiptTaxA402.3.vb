@@ -21,7 +21,7 @@ Partial Public Class arReceiptTaxA402
 
         ' Only paper sizes 0, 1 and 2 are handled; any other value leaves PaperKind as it already
         ' was.
-        Select Case Support.ReportContext.ActiveDocument.Pagesetup.PaperSize
+        Select Case frmInvoiceDetail._paperSizeComboBox.SelectedIndex
             Case 0
                 secDataDefault.PaperKind = CType(Support.ResourceReader.ReadInt32(247920), System.Drawing.Printing.PaperKind)
             Case 1
@@ -71,7 +71,7 @@ Partial Public Class arReceiptTaxA402
         txtPrinterName.Text = Support.StringTable2.GetString(232)
         ' The paper source is turned into text and trimmed of surrounding spaces before it is
         ' shown.
-        txtPaperSource.Text = Trim(CStr(Support.ReportContext.ActiveDocument.Pagesetup.PaperSource))
+        txtPaperSource.Text = Trim(CStr(Me.Printer.PaperSource.SourceName))
 
     End Sub
 

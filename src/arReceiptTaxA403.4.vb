@@ -53,7 +53,7 @@ Partial Public Class arReceiptTaxA403
                 txtAmountPaid.Text = Format(CDbl(objInv.txtAmountPaid.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted paid amount, so any rounding done by the
                 ' format is already applied before the conversion.
-                txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(ConvertAllmontToStr(CDbl(txtAmountPaid.Text)))
+                txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(txtAmountPaid.Text)))
             Else
                 ' A receipt that is not detailed shows the form's placeholder text in every amount
                 ' field and leaves the words blank.

@@ -38,6 +38,11 @@ Partial Public Class arReceiptTaxA405
     End Sub
 
     ''' <summary>
+    ''' Shared, so the token is kept across every instance of this report in the process.
+    ''' </summary>
+    Private Shared _loadTokenId As Integer
+
+    ''' <summary>
     ''' The signature takes a plain EventArgs, so it can handle any event with that shape.
     ''' </summary>
     Private Sub AdvanceLoadToken(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart

@@ -67,6 +67,11 @@ Partial Public Class arReceiptTaxA406
     End Sub
 
     ''' <summary>
+    ''' Shared, so the key is kept across every instance of this report in the process.
+    ''' </summary>
+    Private Shared _reportKey As Integer
+
+    ''' <summary>
     ''' Either resets _reportKey to a table value or steps it by another, once per call.
     ''' </summary>
     Private Sub ToggleSection(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart

@@ -46,7 +46,7 @@ Partial Public Class arReceiptTaxA407
                     Me.txtAmountPaid.Text = Format(CDbl(.txtAmountPaid.Text), StringTable2.GetString(9062))
                     ' The words come from the formatted amount-paid text, so they match the
                     ' printed figure, not the raw form value.
-                    Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(NumberToWords(CDbl(Me.txtAmountPaid.Text)))
+                    Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(Me.txtAmountPaid.Text)))
                 Else
                     Me.txtTotalAmount.Text = .txtEmptyValue.Text
                     Me.txtDiscount.Text = .txtEmptyValue.Text

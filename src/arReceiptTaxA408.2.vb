@@ -56,6 +56,11 @@ Partial Public Class arReceiptTaxA408
         End If
     End Sub
 
+    ''' <summary>
+    ''' Shared, so the count is kept across every instance of this report in the process.
+    ''' </summary>
+    Private Shared _reportFlags As Integer
+
     Private Sub OnGroupFormat(sender As Object, e As EventArgs) Handles MyBase.ReportStart
         ' The comparison result becomes 1 or 0 before it is tested, so this branch only behaves as
         ' intended while the table value is 0 or 1.

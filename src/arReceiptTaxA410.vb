@@ -73,6 +73,11 @@ Partial Public Class arReceiptTaxA410
 
     End Sub
 
+    ''' <summary>
+    ''' Shared, so the key is kept across every instance of this report in the process.
+    ''' </summary>
+    Private Shared _reportKey As Integer
+
     Private Sub OnPageAdvance(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' The comparison becomes 1 or 0 and is matched against a table value. That value, not the
         ' operator, decides whether a key below the threshold or one at or above it resets. A
