@@ -137,4 +137,19 @@ Partial Public Class arReceiptTaxA402
     ''' constructor does not reset it, unlike the per-instance fields above.
     ''' </summary>
     Private Shared _printPass As Integer
+
+    ''' <summary>
+    ''' The program settings that a report reads from the user's stored settings.
+    ''' </summary>
+    Private Enum SystemSetting
+        SystemDocumentSize
+    End Enum
+
+    ''' <summary>
+    ''' The stored number for the setting (its section is this enumeration's name, its key the
+    ''' setting's name); 0 when none is stored.
+    ''' </summary>
+    Private Shared Function GetSettingFromReg(ByVal setting As SystemSetting) As Integer
+        Return CInt(Val(Support.SettingsStore.ReadValue(GetType(SystemSetting).Name, setting.ToString(), "0")))
+    End Function
 End Class

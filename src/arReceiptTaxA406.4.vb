@@ -3,6 +3,11 @@ Partial Public Class arReceiptTaxA406
 
 #Region "Events"
 
+	''' <summary>
+	''' The line record the detail prints, read by field name; Nothing until the report is given one.
+	''' </summary>
+	Private rsData As Support.FieldRecord
+
 	Private Sub HandleDetailFormat(sender As Object, e As EventArgs) Handles DetailBand.Format
 
 		fldDescription.Text = Mid(rsData.Get_Fields("description"), 1, 50)
