@@ -69,7 +69,7 @@ Partial Public Class arReceiptTaxA401
     Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         txtRowNumber.Text = CStr(_lastRowIndex) & StringTable2.GetString(3425)
         With frmInvoiceDetail
-            If .chkShowItemCode.Checked Then
+            If ._showIdCheckBox.Checked Then
                 txtItemName.Text = Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244628)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244632)).Value))
             Else
                 txtItemName.Text = Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244636)).Value))

@@ -21,7 +21,7 @@ Partial Public Class arReceiptTaxA401
             ' Visual Basic Select has no fall-through. A receipt type missing from this list, such
             ' as 2 here, leaves both title labels as designed. Case 3 sets only the subtitle and
             ' Case 4 sets only the title.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(244808)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(244808)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
@@ -51,7 +51,7 @@ Partial Public Class arReceiptTaxA401
         Else
             ' In this table most receipt types take the title typed on the invoice screen rather
             ' than a fixed string. Only cases 0, 1 and 6 use fixed titles.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(244812)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(244812)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
@@ -62,25 +62,25 @@ Partial Public Class arReceiptTaxA401
                 ' not share the Case 3 branch.
                 Case 2
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(303761))
                 Case 5
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
                 Case 6
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(303761))
                 Case 9
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(303761))
             End Select
         End If
@@ -254,8 +254,8 @@ Partial Public Class arReceiptTaxA401
             ProtectedSelfHolder040.Invoke(txtCustomerNo, SelfHolder042.Call(Holder045.Invoke(._customerIdTextBox)))
             ' When the contact test fails, the contact field is set to an empty string rather than
             ' left with its designed text.
-            If SlotHolder078.Call(PloverHolder.Invoke(.txtContact), ResourceReader.ReadInt32(245316), ResourceReader.ReadInt32(245320) <> 0) Then
-                ProtectedSelfHolder040.Invoke(txtContact, SelfHolder042.Call(Holder045.Invoke(.txtContact)))
+            If SlotHolder078.Call(PloverHolder.Invoke(.txtAttention), ResourceReader.ReadInt32(245316), ResourceReader.ReadInt32(245320) <> 0) Then
+                ProtectedSelfHolder040.Invoke(txtContact, SelfHolder042.Call(Holder045.Invoke(.txtAttention)))
             Else
                 ProtectedSelfHolder040.Invoke(txtContact, "")
             End If

@@ -1,6 +1,7 @@
 Partial Public Class arReceiptTaxA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    Friend WithEvents lblTitleSub As DataDynamics.ActiveReports.Label
     Friend WithEvents TextBox1 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TextBox2 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TextBox3 As DataDynamics.ActiveReports.TextBox
@@ -54,7 +55,6 @@ Partial Public Class arReceiptTaxA401
     Friend WithEvents Shape138 As DataDynamics.ActiveReports.Shape
     Friend WithEvents Shape139 As DataDynamics.ActiveReports.Shape
     Friend WithEvents lblTitle As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtReceiptTitle As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblCustomerCode As DataDynamics.ActiveReports.Label
     Friend WithEvents txtRemark As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
@@ -114,8 +114,8 @@ Partial Public Class arReceiptTaxA401
         Me._customerNameTextBox = New DataDynamics.ActiveReports.TextBox()
         Me._customerIdTextBox = New DataDynamics.ActiveReports.TextBox()
         Me._remarkTextBox = New DataDynamics.ActiveReports.TextBox()
+        Me.lblTitleSub = New DataDynamics.ActiveReports.Label()
         Me.lblTitle = New DataDynamics.ActiveReports.Label()
-        Me.txtReceiptTitle = New DataDynamics.ActiveReports.TextBox()
         Me.lblCustomerCode = New DataDynamics.ActiveReports.Label()
         Me.txtRemark = New DataDynamics.ActiveReports.TextBox()
         Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
@@ -169,7 +169,7 @@ Partial Public Class arReceiptTaxA401
         '
         'PageHeaderSection
         '
-        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.lblCustomerName, Me._customerTaxIdTextBox, Me._invoiceIdTextBox, Me.txtTaxId, Me.picLogo, Me._addressTextBox, Me._customerNameTextBox, Me._customerIdTextBox, Me._remarkTextBox, Me.lblTitle, Me.txtReceiptTitle, Me.lblCustomerCode, Me.txtRemark, Me.txtCompanyName, Me.txtAddress, Me.txtCompanyLine, Me.txtCompanyTaxId, Me.txtCustomerName, Me.txtCustomerNameCopy, Me.txtCustomerNo, Me.txtContact, Me.txtAddress1, Me.txtAddress2, Me.txtAddress3, Me.txtCustomerAddress, Me.txtBranch, Me.txtCustomerBranch, Me.txtDocumentDate, Me.txtDueDate, Me.txtDocumentNo, Me.lblDocumentDate, Me.lblDueDate})
+        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.lblCustomerName, Me._customerTaxIdTextBox, Me._invoiceIdTextBox, Me.txtTaxId, Me.picLogo, Me._addressTextBox, Me._customerNameTextBox, Me._customerIdTextBox, Me._remarkTextBox, Me.lblTitleSub, Me.lblTitle, Me.lblCustomerCode, Me.txtRemark, Me.txtCompanyName, Me.txtAddress, Me.txtCompanyLine, Me.txtCompanyTaxId, Me.txtCustomerName, Me.txtCustomerNameCopy, Me.txtCustomerNo, Me.txtContact, Me.txtAddress1, Me.txtAddress2, Me.txtAddress3, Me.txtCustomerAddress, Me.txtBranch, Me.txtCustomerBranch, Me.txtDocumentDate, Me.txtDueDate, Me.txtDocumentNo, Me.lblDocumentDate, Me.lblDueDate})
         Me.PageHeaderSection.Height = 4.18!
         Me.PageHeaderSection.Name = "PageHeaderSection"
         Me.TextBox1.Name = "TextBox1"
@@ -332,16 +332,16 @@ Partial Public Class arReceiptTaxA401
         Me._remarkTextBox.Top = 2.20!
         Me._remarkTextBox.Width = 2.40!
         Me._remarkTextBox.Height = 0.2!
+        Me.lblTitleSub.Name = "lblTitleSub"
+        Me.lblTitleSub.Left = 5.00!
+        Me.lblTitleSub.Top = 2.20!
+        Me.lblTitleSub.Width = 2.40!
+        Me.lblTitleSub.Height = 0.2!
         Me.lblTitle.Name = "lblTitle"
-        Me.lblTitle.Left = 5.00!
-        Me.lblTitle.Top = 2.20!
+        Me.lblTitle.Left = 0.00!
+        Me.lblTitle.Top = 2.42!
         Me.lblTitle.Width = 2.40!
         Me.lblTitle.Height = 0.2!
-        Me.txtReceiptTitle.Name = "txtReceiptTitle"
-        Me.txtReceiptTitle.Left = 0.00!
-        Me.txtReceiptTitle.Top = 2.42!
-        Me.txtReceiptTitle.Width = 2.40!
-        Me.txtReceiptTitle.Height = 0.2!
         Me.lblCustomerCode.Name = "lblCustomerCode"
         Me.lblCustomerCode.Left = 2.50!
         Me.lblCustomerCode.Top = 2.42!

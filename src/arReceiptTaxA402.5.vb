@@ -39,9 +39,9 @@ Partial Public Class arReceiptTaxA402
                 ProtectedSelfHolder040.Apply(txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm._grandTotalTextBox)), StringTable2.GetString(9062)))
                 ProtectedSelfHolder040.Apply(txtDiscount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm._discountTextBox)), StringTable2.GetString(9062)))
                 TextSetter.Apply(lblCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(detailForm._customerNameTextBox), StringTable2.GetString(10647)))
-                ProtectedSelfHolder040.Apply(txtRounding, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm.txtRounding)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Apply(txtRounding, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm.txtRoundOff)), StringTable2.GetString(9062)))
                 ProtectedSelfHolder040.Apply(txtDeduction, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm.txtWithholdingAmount)), StringTable2.GetString(9062)))
-                If ReceiptHolder.Apply(detailForm.cboReceiptType) = ResourceReader.ReadInt32(248024) Then
+                If ReceiptHolder.Apply(detailForm.cmbInvoiceType) = ResourceReader.ReadInt32(248024) Then
                     ' For this document type the deduction is also subtracted. For example, total
                     ' 100, discount 10, rounding 0.5 and deduction 5 give 84.5. Other types ignore
                     ' the deduction and give 89.5.
@@ -124,7 +124,7 @@ Partial Public Class arReceiptTaxA402
 
         ' The document type is read again from the form here, so the title follows it on both
         ' branches.
-        documentType = ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
+        documentType = ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
         If documentType = ResourceReader.ReadInt32(248076) Then
             TextSetter.Apply(lblDocumentTitle, InstanceHolder095.Invoke(StringTable2.GetString(323279), Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), StringTable2.GetString(10647)))
         Else

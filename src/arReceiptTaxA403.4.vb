@@ -39,7 +39,7 @@ Partial Public Class arReceiptTaxA403
                 lblCustomer.Text = StringTable2.GetString(295484) & objInv._customerNameTextBox.Text & StringTable2.GetString(10647)
                 txtStamp.Text = Format(CDbl(objInv.txtStampDuty.Text), StringTable2.GetString(9062))
                 txtDiscount.Text = Format(CDbl(objInv._discountTextBox.Text), StringTable2.GetString(9062))
-                blTest = objInv.cboReceiptType.SelectedIndex = ResourceReader.ReadInt32(252152)
+                blTest = objInv.cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(252152)
                 If blTest Then
                     ' The net amount parses back the texts just formatted above, not the form's
                     ' raw values, so the format must give text that CDbl can read again. For
@@ -186,7 +186,7 @@ Partial Public Class arReceiptTaxA403
 
         ' The header, title, company and number fields below are filled in both branches.
         lblHeader.Text = "" & RecordStore.Product.HeaderText1
-        intDocumentType = ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType.SelectedIndex
+        intDocumentType = ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
         blShow = intDocumentType = ResourceReader.ReadInt32(252312)
         If blShow Then
             ' The title prefix depends on the document type chosen on the invoice form.

@@ -69,14 +69,14 @@ Partial Public Class arReceiptTaxA403
             ' the same fixed text in both branches.
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboCopy) - ResourceReader.ReadInt32(252428)
                 Case 0
-                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
+                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252432), ResourceReader.ReadInt32(252436)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252440)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252444))
                 Case 1
-                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
+                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252448), ResourceReader.ReadInt32(252452)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326111))
@@ -89,21 +89,21 @@ Partial Public Class arReceiptTaxA403
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252464), ResourceReader.ReadInt32(252468)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252472))
                 Case 3
-                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
+                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252476), ResourceReader.ReadInt32(252480)))
                     ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252484)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252488))
                 Case 4
-                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
+                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252492), ResourceReader.ReadInt32(252496)))
                     ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252500)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252504))
                 Case 5
-                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
+                    TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252508), ResourceReader.ReadInt32(252512)))

@@ -109,14 +109,9 @@ Partial Public Class arReceiptTaxA403
 		_pageLimit = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.LinesPerPage)
 		InitializeComponent()
 	End Sub
-	Friend WithEvents lblChequeNumber As DataDynamics.ActiveReports.Label
-	Friend WithEvents chkEspece As DataDynamics.ActiveReports.CheckBox
-	Friend WithEvents chkCBancaire As DataDynamics.ActiveReports.CheckBox
-	Friend WithEvents chkCheck As DataDynamics.ActiveReports.CheckBox
-	Friend WithEvents chkTraite As DataDynamics.ActiveReports.CheckBox
-	Friend WithEvents txtChequeDate As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents txtChequeNumber As DataDynamics.ActiveReports.TextBox
-	Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
+	Friend WithEvents txtLblPrintStatusData As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAdditionalCopyText As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtCopyType As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtLineNumber As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtDescription As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
@@ -170,6 +165,14 @@ Partial Public Class arReceiptTaxA403
 	Friend WithEvents txtObservation As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents txtWithholdingAmount As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents lblCustomer As DataDynamics.ActiveReports.Label
+	Friend WithEvents chkEspece As DataDynamics.ActiveReports.CheckBox
+	Friend WithEvents chkCBancaire As DataDynamics.ActiveReports.CheckBox
+	Friend WithEvents chkCheck As DataDynamics.ActiveReports.CheckBox
+	Friend WithEvents chkTraite As DataDynamics.ActiveReports.CheckBox
+	Friend WithEvents txtChequeDate As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtChequeNumber As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
+	Friend WithEvents lblChequeNumber As DataDynamics.ActiveReports.Label
 	Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
 	Friend WithEvents picStamp As DataDynamics.ActiveReports.Picture
 	Friend WithEvents lblBankAccount As DataDynamics.ActiveReports.Label
@@ -244,6 +247,9 @@ Partial Public Class arReceiptTaxA403
 		Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
 		Me.picLogo = New DataDynamics.ActiveReports.Picture()
 		Me.txtAddress = New DataDynamics.ActiveReports.TextBox()
+		Me.txtLblPrintStatusData = New DataDynamics.ActiveReports.TextBox()
+		Me.txtAdditionalCopyText = New DataDynamics.ActiveReports.TextBox()
+		Me.txtCopyType = New DataDynamics.ActiveReports.TextBox()
 		Me.lblNotes = New DataDynamics.ActiveReports.Label()
 		Me.txtPrintText = New DataDynamics.ActiveReports.TextBox()
 		Me.txtCompanyInfo = New DataDynamics.ActiveReports.TextBox()
@@ -275,14 +281,6 @@ Partial Public Class arReceiptTaxA403
 		Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
 		Me.lblDate = New DataDynamics.ActiveReports.Label()
 		Me.txtBank = New DataDynamics.ActiveReports.TextBox()
-		Me.lblChequeNumber = New DataDynamics.ActiveReports.Label()
-		Me.chkEspece = New DataDynamics.ActiveReports.CheckBox()
-		Me.chkCBancaire = New DataDynamics.ActiveReports.CheckBox()
-		Me.chkCheck = New DataDynamics.ActiveReports.CheckBox()
-		Me.chkTraite = New DataDynamics.ActiveReports.CheckBox()
-		Me.txtChequeDate = New DataDynamics.ActiveReports.TextBox()
-		Me.txtChequeNumber = New DataDynamics.ActiveReports.TextBox()
-		Me.lblChequeDate = New DataDynamics.ActiveReports.Label()
 		Me.txtReceiptNumber = New DataDynamics.ActiveReports.TextBox()
 		Me.txtTotal = New DataDynamics.ActiveReports.TextBox()
 		Me.txtWithholding = New DataDynamics.ActiveReports.TextBox()
@@ -293,6 +291,14 @@ Partial Public Class arReceiptTaxA403
 		Me.txtObservation = New DataDynamics.ActiveReports.TextBox()
 		Me.txtWithholdingAmount = New DataDynamics.ActiveReports.TextBox()
 		Me.lblCustomer = New DataDynamics.ActiveReports.Label()
+		Me.chkEspece = New DataDynamics.ActiveReports.CheckBox()
+		Me.chkCBancaire = New DataDynamics.ActiveReports.CheckBox()
+		Me.chkCheck = New DataDynamics.ActiveReports.CheckBox()
+		Me.chkTraite = New DataDynamics.ActiveReports.CheckBox()
+		Me.txtChequeDate = New DataDynamics.ActiveReports.TextBox()
+		Me.txtChequeNumber = New DataDynamics.ActiveReports.TextBox()
+		Me.lblChequeDate = New DataDynamics.ActiveReports.Label()
+		Me.lblChequeNumber = New DataDynamics.ActiveReports.Label()
 		Me.picStamp = New DataDynamics.ActiveReports.Picture()
 		Me.lblBankAccount = New DataDynamics.ActiveReports.Label()
 		Me.lblTaxNumber = New DataDynamics.ActiveReports.Label()
@@ -304,8 +310,8 @@ Partial Public Class arReceiptTaxA403
 		'
 		'PageHeader1
 		'
-		Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtField01, Me.txtField02, Me.txtField03, Me.txtField04, Me.txtField05, Me.txtField06, Me.txtField07, Me.txtField08, Me.txtField09, Me.txtField10, Me.txtField11, Me.txtField12, Me.txtField13, Me.txtField14, Me.txtField15, Me.txtField16, Me.txtField17, Me.txtField18, Me.txtField19, Me.txtField20, Me.txtField21, Me.txtField22, Me.txtField23, Me.txtField24, Me.txtField25, Me.txtField26, Me.txtField27, Me.txtField28, Me.txtField29, Me.txtField30, Me.txtField31, Me.txtField32, Me.txtField33, Me.lblNotice, Me.txtCaption, Me.txtCompanyName, Me.picLogo, Me.txtAddress, Me.lblNotes, Me.txtPrintText, Me.txtCompanyInfo, Me.txtCompanyDetails, Me.txtCompanyFooter, Me.txtCustomerName, Me.txtCustomerNameSmall, Me.txtNotesData, Me.txtTaxNumberData, Me.txtCity, Me.txtPhoneData, Me.txtAddressInfo, Me.txtProfessionData, Me.txtProfession, Me.txtTaxOfficeData, Me.txtTaxOffice, Me.txtIssueDate, Me.txtIssueTime, Me.txtTotalAmount, Me.lblIssueDate, Me.lblIssueTime})
-		Me.PageHeader1.Height = 4.40!
+		Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtField01, Me.txtField02, Me.txtField03, Me.txtField04, Me.txtField05, Me.txtField06, Me.txtField07, Me.txtField08, Me.txtField09, Me.txtField10, Me.txtField11, Me.txtField12, Me.txtField13, Me.txtField14, Me.txtField15, Me.txtField16, Me.txtField17, Me.txtField18, Me.txtField19, Me.txtField20, Me.txtField21, Me.txtField22, Me.txtField23, Me.txtField24, Me.txtField25, Me.txtField26, Me.txtField27, Me.txtField28, Me.txtField29, Me.txtField30, Me.txtField31, Me.txtField32, Me.txtField33, Me.lblNotice, Me.txtCaption, Me.txtCompanyName, Me.picLogo, Me.txtAddress, Me.txtLblPrintStatusData, Me.txtAdditionalCopyText, Me.txtCopyType, Me.lblNotes, Me.txtPrintText, Me.txtCompanyInfo, Me.txtCompanyDetails, Me.txtCompanyFooter, Me.txtCustomerName, Me.txtCustomerNameSmall, Me.txtNotesData, Me.txtTaxNumberData, Me.txtCity, Me.txtPhoneData, Me.txtAddressInfo, Me.txtProfessionData, Me.txtProfession, Me.txtTaxOfficeData, Me.txtTaxOffice, Me.txtIssueDate, Me.txtIssueTime, Me.txtTotalAmount, Me.lblIssueDate, Me.lblIssueTime})
+		Me.PageHeader1.Height = 4.62!
 		Me.PageHeader1.Name = "PageHeader1"
 		Me.txtField01.Name = "txtField01"
 		Me.txtField01.Left = 0.00!
@@ -497,109 +503,124 @@ Partial Public Class arReceiptTaxA403
 		Me.txtAddress.Top = 2.64!
 		Me.txtAddress.Width = 2.40!
 		Me.txtAddress.Height = 0.2!
+		Me.txtLblPrintStatusData.Name = "txtLblPrintStatusData"
+		Me.txtLblPrintStatusData.Left = 5.00!
+		Me.txtLblPrintStatusData.Top = 2.64!
+		Me.txtLblPrintStatusData.Width = 2.40!
+		Me.txtLblPrintStatusData.Height = 0.2!
+		Me.txtAdditionalCopyText.Name = "txtAdditionalCopyText"
+		Me.txtAdditionalCopyText.Left = 0.00!
+		Me.txtAdditionalCopyText.Top = 2.86!
+		Me.txtAdditionalCopyText.Width = 2.40!
+		Me.txtAdditionalCopyText.Height = 0.2!
+		Me.txtCopyType.Name = "txtCopyType"
+		Me.txtCopyType.Left = 2.50!
+		Me.txtCopyType.Top = 2.86!
+		Me.txtCopyType.Width = 2.40!
+		Me.txtCopyType.Height = 0.2!
 		Me.lblNotes.Name = "lblNotes"
 		Me.lblNotes.Left = 5.00!
-		Me.lblNotes.Top = 2.64!
+		Me.lblNotes.Top = 2.86!
 		Me.lblNotes.Width = 2.40!
 		Me.lblNotes.Height = 0.2!
 		Me.txtPrintText.Name = "txtPrintText"
 		Me.txtPrintText.Left = 0.00!
-		Me.txtPrintText.Top = 2.86!
+		Me.txtPrintText.Top = 3.08!
 		Me.txtPrintText.Width = 2.40!
 		Me.txtPrintText.Height = 0.2!
 		Me.txtCompanyInfo.Name = "txtCompanyInfo"
 		Me.txtCompanyInfo.Left = 2.50!
-		Me.txtCompanyInfo.Top = 2.86!
+		Me.txtCompanyInfo.Top = 3.08!
 		Me.txtCompanyInfo.Width = 2.40!
 		Me.txtCompanyInfo.Height = 0.2!
 		Me.txtCompanyDetails.Name = "txtCompanyDetails"
 		Me.txtCompanyDetails.Left = 5.00!
-		Me.txtCompanyDetails.Top = 2.86!
+		Me.txtCompanyDetails.Top = 3.08!
 		Me.txtCompanyDetails.Width = 2.40!
 		Me.txtCompanyDetails.Height = 0.2!
 		Me.txtCompanyFooter.Name = "txtCompanyFooter"
 		Me.txtCompanyFooter.Left = 0.00!
-		Me.txtCompanyFooter.Top = 3.08!
+		Me.txtCompanyFooter.Top = 3.30!
 		Me.txtCompanyFooter.Width = 2.40!
 		Me.txtCompanyFooter.Height = 0.2!
 		Me.txtCustomerName.Name = "txtCustomerName"
 		Me.txtCustomerName.Left = 2.50!
-		Me.txtCustomerName.Top = 3.08!
+		Me.txtCustomerName.Top = 3.30!
 		Me.txtCustomerName.Width = 2.40!
 		Me.txtCustomerName.Height = 0.2!
 		Me.txtCustomerNameSmall.Name = "txtCustomerNameSmall"
 		Me.txtCustomerNameSmall.Left = 5.00!
-		Me.txtCustomerNameSmall.Top = 3.08!
+		Me.txtCustomerNameSmall.Top = 3.30!
 		Me.txtCustomerNameSmall.Width = 2.40!
 		Me.txtCustomerNameSmall.Height = 0.2!
 		Me.txtNotesData.Name = "txtNotesData"
 		Me.txtNotesData.Left = 0.00!
-		Me.txtNotesData.Top = 3.30!
+		Me.txtNotesData.Top = 3.52!
 		Me.txtNotesData.Width = 2.40!
 		Me.txtNotesData.Height = 0.2!
 		Me.txtTaxNumberData.Name = "txtTaxNumberData"
 		Me.txtTaxNumberData.Left = 2.50!
-		Me.txtTaxNumberData.Top = 3.30!
+		Me.txtTaxNumberData.Top = 3.52!
 		Me.txtTaxNumberData.Width = 2.40!
 		Me.txtTaxNumberData.Height = 0.2!
 		Me.txtCity.Name = "txtCity"
 		Me.txtCity.Left = 5.00!
-		Me.txtCity.Top = 3.30!
+		Me.txtCity.Top = 3.52!
 		Me.txtCity.Width = 2.40!
 		Me.txtCity.Height = 0.2!
 		Me.txtPhoneData.Name = "txtPhoneData"
 		Me.txtPhoneData.Left = 0.00!
-		Me.txtPhoneData.Top = 3.52!
+		Me.txtPhoneData.Top = 3.74!
 		Me.txtPhoneData.Width = 2.40!
 		Me.txtPhoneData.Height = 0.2!
 		Me.txtAddressInfo.Name = "txtAddressInfo"
 		Me.txtAddressInfo.Left = 2.50!
-		Me.txtAddressInfo.Top = 3.52!
+		Me.txtAddressInfo.Top = 3.74!
 		Me.txtAddressInfo.Width = 2.40!
 		Me.txtAddressInfo.Height = 0.2!
 		Me.txtProfessionData.Name = "txtProfessionData"
 		Me.txtProfessionData.Left = 5.00!
-		Me.txtProfessionData.Top = 3.52!
+		Me.txtProfessionData.Top = 3.74!
 		Me.txtProfessionData.Width = 2.40!
 		Me.txtProfessionData.Height = 0.2!
 		Me.txtProfession.Name = "txtProfession"
 		Me.txtProfession.Left = 0.00!
-		Me.txtProfession.Top = 3.74!
+		Me.txtProfession.Top = 3.96!
 		Me.txtProfession.Width = 2.40!
 		Me.txtProfession.Height = 0.2!
 		Me.txtTaxOfficeData.Name = "txtTaxOfficeData"
 		Me.txtTaxOfficeData.Left = 2.50!
-		Me.txtTaxOfficeData.Top = 3.74!
+		Me.txtTaxOfficeData.Top = 3.96!
 		Me.txtTaxOfficeData.Width = 2.40!
 		Me.txtTaxOfficeData.Height = 0.2!
 		Me.txtTaxOffice.Name = "txtTaxOffice"
 		Me.txtTaxOffice.Left = 5.00!
-		Me.txtTaxOffice.Top = 3.74!
+		Me.txtTaxOffice.Top = 3.96!
 		Me.txtTaxOffice.Width = 2.40!
 		Me.txtTaxOffice.Height = 0.2!
 		Me.txtIssueDate.Name = "txtIssueDate"
 		Me.txtIssueDate.Left = 0.00!
-		Me.txtIssueDate.Top = 3.96!
+		Me.txtIssueDate.Top = 4.18!
 		Me.txtIssueDate.Width = 2.40!
 		Me.txtIssueDate.Height = 0.2!
 		Me.txtIssueTime.Name = "txtIssueTime"
 		Me.txtIssueTime.Left = 2.50!
-		Me.txtIssueTime.Top = 3.96!
+		Me.txtIssueTime.Top = 4.18!
 		Me.txtIssueTime.Width = 2.40!
 		Me.txtIssueTime.Height = 0.2!
 		Me.txtTotalAmount.Name = "txtTotalAmount"
 		Me.txtTotalAmount.Left = 5.00!
-		Me.txtTotalAmount.Top = 3.96!
+		Me.txtTotalAmount.Top = 4.18!
 		Me.txtTotalAmount.Width = 2.40!
 		Me.txtTotalAmount.Height = 0.2!
 		Me.lblIssueDate.Name = "lblIssueDate"
 		Me.lblIssueDate.Left = 0.00!
-		Me.lblIssueDate.Top = 4.18!
+		Me.lblIssueDate.Top = 4.40!
 		Me.lblIssueDate.Width = 2.40!
 		Me.lblIssueDate.Height = 0.2!
 		Me.lblIssueTime.Name = "lblIssueTime"
 		Me.lblIssueTime.Left = 2.50!
-		Me.lblIssueTime.Top = 4.18!
+		Me.lblIssueTime.Top = 4.40!
 		Me.lblIssueTime.Width = 2.40!
 		Me.lblIssueTime.Height = 0.2!
 		'
@@ -646,7 +667,7 @@ Partial Public Class arReceiptTaxA403
 		'
 		'PageFooter1
 		'
-		Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.lblDate, Me.txtBank, Me.lblChequeNumber, Me.chkEspece, Me.chkCBancaire, Me.chkCheck, Me.chkTraite, Me.txtChequeDate, Me.txtChequeNumber, Me.lblChequeDate, Me.txtReceiptNumber, Me.txtTotal, Me.txtWithholding, Me.txtNetAmount, Me.txtStamp, Me.txtAmountPaid, Me.txtAmountInWords, Me.txtObservation, Me.txtWithholdingAmount, Me.lblCustomer, Me.picStamp, Me.lblBankAccount, Me.lblTaxNumber, Me.lblDateCopy, Me.lblHeader, Me.lblTitle, Me.txtIssuer, Me.lblNumber})
+		Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.lblDate, Me.txtBank, Me.txtReceiptNumber, Me.txtTotal, Me.txtWithholding, Me.txtNetAmount, Me.txtStamp, Me.txtAmountPaid, Me.txtAmountInWords, Me.txtObservation, Me.txtWithholdingAmount, Me.lblCustomer, Me.chkEspece, Me.chkCBancaire, Me.chkCheck, Me.chkTraite, Me.txtChequeDate, Me.txtChequeNumber, Me.lblChequeDate, Me.lblChequeNumber, Me.picStamp, Me.lblBankAccount, Me.lblTaxNumber, Me.lblDateCopy, Me.lblHeader, Me.lblTitle, Me.txtIssuer, Me.lblNumber})
 		Me.PageFooter1.Height = 2.20!
 		Me.PageFooter1.Name = "PageFooter1"
 		Me.txtDiscount.Name = "txtDiscount"
@@ -664,96 +685,96 @@ Partial Public Class arReceiptTaxA403
 		Me.txtBank.Top = 0.00!
 		Me.txtBank.Width = 2.40!
 		Me.txtBank.Height = 0.2!
-		Me.lblChequeNumber.Name = "lblChequeNumber"
-		Me.lblChequeNumber.Left = 0.00!
-		Me.lblChequeNumber.Top = 0.22!
-		Me.lblChequeNumber.Width = 2.40!
-		Me.lblChequeNumber.Height = 0.2!
+		Me.txtReceiptNumber.Name = "txtReceiptNumber"
+		Me.txtReceiptNumber.Left = 0.00!
+		Me.txtReceiptNumber.Top = 0.22!
+		Me.txtReceiptNumber.Width = 2.40!
+		Me.txtReceiptNumber.Height = 0.2!
+		Me.txtTotal.Name = "txtTotal"
+		Me.txtTotal.Left = 2.50!
+		Me.txtTotal.Top = 0.22!
+		Me.txtTotal.Width = 2.40!
+		Me.txtTotal.Height = 0.2!
+		Me.txtWithholding.Name = "txtWithholding"
+		Me.txtWithholding.Left = 5.00!
+		Me.txtWithholding.Top = 0.22!
+		Me.txtWithholding.Width = 2.40!
+		Me.txtWithholding.Height = 0.2!
+		Me.txtNetAmount.Name = "txtNetAmount"
+		Me.txtNetAmount.Left = 0.00!
+		Me.txtNetAmount.Top = 0.44!
+		Me.txtNetAmount.Width = 2.40!
+		Me.txtNetAmount.Height = 0.2!
+		Me.txtStamp.Name = "txtStamp"
+		Me.txtStamp.Left = 2.50!
+		Me.txtStamp.Top = 0.44!
+		Me.txtStamp.Width = 2.40!
+		Me.txtStamp.Height = 0.2!
+		Me.txtAmountPaid.Name = "txtAmountPaid"
+		Me.txtAmountPaid.Left = 5.00!
+		Me.txtAmountPaid.Top = 0.44!
+		Me.txtAmountPaid.Width = 2.40!
+		Me.txtAmountPaid.Height = 0.2!
+		Me.txtAmountInWords.Name = "txtAmountInWords"
+		Me.txtAmountInWords.Left = 0.00!
+		Me.txtAmountInWords.Top = 0.66!
+		Me.txtAmountInWords.Width = 2.40!
+		Me.txtAmountInWords.Height = 0.2!
+		Me.txtObservation.Name = "txtObservation"
+		Me.txtObservation.Left = 2.50!
+		Me.txtObservation.Top = 0.66!
+		Me.txtObservation.Width = 2.40!
+		Me.txtObservation.Height = 0.2!
+		Me.txtWithholdingAmount.Name = "txtWithholdingAmount"
+		Me.txtWithholdingAmount.Left = 5.00!
+		Me.txtWithholdingAmount.Top = 0.66!
+		Me.txtWithholdingAmount.Width = 2.40!
+		Me.txtWithholdingAmount.Height = 0.2!
+		Me.lblCustomer.Name = "lblCustomer"
+		Me.lblCustomer.Left = 0.00!
+		Me.lblCustomer.Top = 0.88!
+		Me.lblCustomer.Width = 2.40!
+		Me.lblCustomer.Height = 0.2!
 		Me.chkEspece.Name = "chkEspece"
 		Me.chkEspece.Left = 2.50!
-		Me.chkEspece.Top = 0.22!
+		Me.chkEspece.Top = 0.88!
 		Me.chkEspece.Width = 2.40!
 		Me.chkEspece.Height = 0.2!
 		Me.chkCBancaire.Name = "chkCBancaire"
 		Me.chkCBancaire.Left = 5.00!
-		Me.chkCBancaire.Top = 0.22!
+		Me.chkCBancaire.Top = 0.88!
 		Me.chkCBancaire.Width = 2.40!
 		Me.chkCBancaire.Height = 0.2!
 		Me.chkCheck.Name = "chkCheck"
 		Me.chkCheck.Left = 0.00!
-		Me.chkCheck.Top = 0.44!
+		Me.chkCheck.Top = 1.10!
 		Me.chkCheck.Width = 2.40!
 		Me.chkCheck.Height = 0.2!
 		Me.chkTraite.Name = "chkTraite"
 		Me.chkTraite.Left = 2.50!
-		Me.chkTraite.Top = 0.44!
+		Me.chkTraite.Top = 1.10!
 		Me.chkTraite.Width = 2.40!
 		Me.chkTraite.Height = 0.2!
 		Me.txtChequeDate.Name = "txtChequeDate"
 		Me.txtChequeDate.Left = 5.00!
-		Me.txtChequeDate.Top = 0.44!
+		Me.txtChequeDate.Top = 1.10!
 		Me.txtChequeDate.Width = 2.40!
 		Me.txtChequeDate.Height = 0.2!
 		Me.txtChequeNumber.Name = "txtChequeNumber"
 		Me.txtChequeNumber.Left = 0.00!
-		Me.txtChequeNumber.Top = 0.66!
+		Me.txtChequeNumber.Top = 1.32!
 		Me.txtChequeNumber.Width = 2.40!
 		Me.txtChequeNumber.Height = 0.2!
 		Me.lblChequeDate.Name = "lblChequeDate"
 		Me.lblChequeDate.Left = 2.50!
-		Me.lblChequeDate.Top = 0.66!
+		Me.lblChequeDate.Top = 1.32!
 		Me.lblChequeDate.Width = 2.40!
 		Me.lblChequeDate.Height = 0.2!
-		Me.txtReceiptNumber.Name = "txtReceiptNumber"
-		Me.txtReceiptNumber.Left = 5.00!
-		Me.txtReceiptNumber.Top = 0.66!
-		Me.txtReceiptNumber.Width = 2.40!
-		Me.txtReceiptNumber.Height = 0.2!
-		Me.txtTotal.Name = "txtTotal"
-		Me.txtTotal.Left = 0.00!
-		Me.txtTotal.Top = 0.88!
-		Me.txtTotal.Width = 2.40!
-		Me.txtTotal.Height = 0.2!
-		Me.txtWithholding.Name = "txtWithholding"
-		Me.txtWithholding.Left = 2.50!
-		Me.txtWithholding.Top = 0.88!
-		Me.txtWithholding.Width = 2.40!
-		Me.txtWithholding.Height = 0.2!
-		Me.txtNetAmount.Name = "txtNetAmount"
-		Me.txtNetAmount.Left = 5.00!
-		Me.txtNetAmount.Top = 0.88!
-		Me.txtNetAmount.Width = 2.40!
-		Me.txtNetAmount.Height = 0.2!
-		Me.txtStamp.Name = "txtStamp"
-		Me.txtStamp.Left = 0.00!
-		Me.txtStamp.Top = 1.10!
-		Me.txtStamp.Width = 2.40!
-		Me.txtStamp.Height = 0.2!
-		Me.txtAmountPaid.Name = "txtAmountPaid"
-		Me.txtAmountPaid.Left = 2.50!
-		Me.txtAmountPaid.Top = 1.10!
-		Me.txtAmountPaid.Width = 2.40!
-		Me.txtAmountPaid.Height = 0.2!
-		Me.txtAmountInWords.Name = "txtAmountInWords"
-		Me.txtAmountInWords.Left = 5.00!
-		Me.txtAmountInWords.Top = 1.10!
-		Me.txtAmountInWords.Width = 2.40!
-		Me.txtAmountInWords.Height = 0.2!
-		Me.txtObservation.Name = "txtObservation"
-		Me.txtObservation.Left = 0.00!
-		Me.txtObservation.Top = 1.32!
-		Me.txtObservation.Width = 2.40!
-		Me.txtObservation.Height = 0.2!
-		Me.txtWithholdingAmount.Name = "txtWithholdingAmount"
-		Me.txtWithholdingAmount.Left = 2.50!
-		Me.txtWithholdingAmount.Top = 1.32!
-		Me.txtWithholdingAmount.Width = 2.40!
-		Me.txtWithholdingAmount.Height = 0.2!
-		Me.lblCustomer.Name = "lblCustomer"
-		Me.lblCustomer.Left = 5.00!
-		Me.lblCustomer.Top = 1.32!
-		Me.lblCustomer.Width = 2.40!
-		Me.lblCustomer.Height = 0.2!
+		Me.lblChequeNumber.Name = "lblChequeNumber"
+		Me.lblChequeNumber.Left = 5.00!
+		Me.lblChequeNumber.Top = 1.32!
+		Me.lblChequeNumber.Width = 2.40!
+		Me.lblChequeNumber.Height = 0.2!
 		Me.picStamp.Name = "picStamp"
 		Me.picStamp.Left = 0.00!
 		Me.picStamp.Top = 1.54!

@@ -46,7 +46,7 @@ Partial Public Class arReceiptTaxA404
                 txtStampDutyAmount.Text = Format(CDbl(frmDetails.txtStampDuty.Text), Support.StringTable2.GetString(9062))
                 ' This receipt-type comparison decides only whether stamp duty is subtracted
                 ' from the net amount.
-                bTest = Support.ReceiptHolder.Invoke(frmDetails.cboReceiptType) = Support.ResourceReader.ReadInt32(256568)
+                bTest = Support.ReceiptHolder.Invoke(frmDetails.cmbInvoiceType) = Support.ResourceReader.ReadInt32(256568)
                 If bTest Then
                     ' Net is worked out from the report boxes that were just formatted, so it
                     ' uses the rounding the format produced, not the form's raw values. With
@@ -58,7 +58,7 @@ Partial Public Class arReceiptTaxA404
                 End If
                 ' Payable is copied from the form, not derived from net, so the two can differ
                 ' on the printed receipt.
-                txtPayableAmount.Text = Format(CDbl(frmDetails.txtPayableAmount.Text), Support.StringTable2.GetString(9062))
+                txtPayableAmount.Text = Format(CDbl(frmDetails._grandTotalTextBox.Text), Support.StringTable2.GetString(9062))
                 ' The amount in words is built from the formatted payable text, so it matches
                 ' the printed figure.
                 txtAmountInWords.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Invoke(CDbl(txtPayableAmount.Text)))
@@ -206,7 +206,7 @@ Partial Public Class arReceiptTaxA404
         lblCompanyName.Text = "" & Support.RecordStore.Product.CompanyName
         ' This runs after both branches, so a blank receipt still shows the company, receipt
         ' numbers and contacts.
-        lReceiptType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
+        lReceiptType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
         ' The receipt type chooses the prefix of the top number. The bottom number always uses
         ' one prefix.
         bShow = lReceiptType = Support.ResourceReader.ReadInt32(256728)

@@ -292,8 +292,8 @@ Partial Public Class arReceiptTaxA404
 			ProtectedSelfHolder040.Apply(txtControlNumber, SelfHolder042.Invoke(Holder045.Apply(.txtControlNo)))
 			' The order number is printed only when this test on txtOrderNo passes. Otherwise it
 			' is cleared so earlier text does not remain.
-			If SlotHolder078.Invoke(PloverHolder.Apply(.txtOrderNumber), ResourceReader.ReadInt32(257440), ResourceReader.ReadInt32(257444) <> 0) Then
-				ProtectedSelfHolder040.Apply(txtOrderNumber, SelfHolder042.Invoke(Holder045.Apply(.txtOrderNumber)))
+			If SlotHolder078.Invoke(PloverHolder.Apply(.txtPONumber), ResourceReader.ReadInt32(257440), ResourceReader.ReadInt32(257444) <> 0) Then
+				ProtectedSelfHolder040.Apply(txtOrderNumber, SelfHolder042.Invoke(Holder045.Apply(.txtPONumber)))
 			Else
 				ProtectedSelfHolder040.Apply(txtOrderNumber, "")
 			End If
@@ -311,7 +311,7 @@ Partial Public Class arReceiptTaxA404
 			' The due date goes through more conversion steps than the delivery date below. Both
 			' use a date format read from resources.
 			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(._dateDuePicker)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
-			ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(.dtpDeliveryDate), CType(ResourceReader.ReadInt32(257460), DateFormat))))
+			ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(.dtpShipDate), CType(ResourceReader.ReadInt32(257460), DateFormat))))
 			ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(._remarkTextBox)))
 			' Both branches set visibility explicitly, so the state never carries over from a
 			' previous receipt.

@@ -13,14 +13,8 @@ Partial Public Class arReceiptTaxA404
     Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
     Private WithEvents Detail As DataDynamics.ActiveReports.Detail
     Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter
-    Friend WithEvents lblPaymentBank As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblPaymentCredit As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblPaymentCash As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblPaymentCheque As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtBankName As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents txtChequeNumber As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents lblBankCaption As DataDynamics.ActiveReports.Label
-    Friend WithEvents lblChequeCaption As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtCompanySlogan As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCompanyActivity As DataDynamics.ActiveReports.TextBox
     Friend WithEvents Field01 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents Field02 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents Field03 As DataDynamics.ActiveReports.TextBox
@@ -74,6 +68,14 @@ Partial Public Class arReceiptTaxA404
     Friend WithEvents txtContact As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtComments As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblVatRate As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentCash As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentCheque As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentBank As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentCredit As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtBankName As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtChequeNumber As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblBankCaption As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblChequeCaption As DataDynamics.ActiveReports.Label
     Friend WithEvents txtPaymentDescription As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPaymentDetails As DataDynamics.ActiveReports.TextBox
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
@@ -151,6 +153,8 @@ Partial Public Class arReceiptTaxA404
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
         Me.txtTaxID = New DataDynamics.ActiveReports.TextBox()
         Me.txtAddress = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCompanySlogan = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCompanyActivity = New DataDynamics.ActiveReports.TextBox()
         Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
         Me.lblControlNumber = New DataDynamics.ActiveReports.Label()
         Me.txtCompanyAddress = New DataDynamics.ActiveReports.TextBox()
@@ -179,14 +183,6 @@ Partial Public Class arReceiptTaxA404
         Me.txtQuantity = New DataDynamics.ActiveReports.TextBox()
         Me.txtRate = New DataDynamics.ActiveReports.TextBox()
         Me.txtTax = New DataDynamics.ActiveReports.TextBox()
-        Me.lblPaymentBank = New DataDynamics.ActiveReports.Label()
-        Me.lblPaymentCredit = New DataDynamics.ActiveReports.Label()
-        Me.lblPaymentCash = New DataDynamics.ActiveReports.Label()
-        Me.lblPaymentCheque = New DataDynamics.ActiveReports.Label()
-        Me.txtBankName = New DataDynamics.ActiveReports.TextBox()
-        Me.txtChequeNumber = New DataDynamics.ActiveReports.TextBox()
-        Me.lblBankCaption = New DataDynamics.ActiveReports.Label()
-        Me.lblChequeCaption = New DataDynamics.ActiveReports.Label()
         Me.txtInvoiceKey = New DataDynamics.ActiveReports.TextBox()
         Me.txtGrossAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtVatAmount = New DataDynamics.ActiveReports.TextBox()
@@ -198,6 +194,14 @@ Partial Public Class arReceiptTaxA404
         Me.txtContact = New DataDynamics.ActiveReports.TextBox()
         Me.txtComments = New DataDynamics.ActiveReports.TextBox()
         Me.lblVatRate = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentCash = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentCheque = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentBank = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentCredit = New DataDynamics.ActiveReports.Label()
+        Me.txtBankName = New DataDynamics.ActiveReports.TextBox()
+        Me.txtChequeNumber = New DataDynamics.ActiveReports.TextBox()
+        Me.lblBankCaption = New DataDynamics.ActiveReports.Label()
+        Me.lblChequeCaption = New DataDynamics.ActiveReports.Label()
         Me.txtPaymentDescription = New DataDynamics.ActiveReports.TextBox()
         Me.txtPaymentDetails = New DataDynamics.ActiveReports.TextBox()
         Me.picStamp = New DataDynamics.ActiveReports.Picture()
@@ -212,8 +216,8 @@ Partial Public Class arReceiptTaxA404
         '
         'PageHeader
         '
-        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Field01, Me.Field02, Me.Field03, Me.Field04, Me.Field05, Me.Field06, Me.Field07, Me.Field08, Me.Field09, Me.Field10, Me.Field11, Me.Field12, Me.Field13, Me.Field14, Me.Field15, Me.Field16, Me.Field17, Me.Field18, Me.Field19, Me.Field20, Me.Field21, Me.Field22, Me.Field23, Me.Field24, Me.Field25, Me.Field26, Me.Field27, Me.Field28, Me.Field29, Me.Field30, Me.Field31, Me.Field32, Me.Field33, Me.Field34, Me.CaptionLabel, Me.ValueLabel, Me.picLogo, Me.txtTaxID, Me.txtAddress, Me.txtCompanyName, Me.lblControlNumber, Me.txtCompanyAddress, Me.txtCustomerName, Me.txtPhone, Me.txtInvoiceNumber, Me.bcInvoiceNumber, Me.txtControlNumber, Me.txtOrderNumber, Me.txtSellerCode, Me.txtSellerName, Me.txtWarehouse, Me.txtReference, Me.txtPaymentTerms, Me.txtCurrency, Me.txtDueDate, Me.txtDeliveryDate, Me.txtNotes, Me.lblDueDate, Me.lblDeliveryDate})
-        Me.PageHeader.Height = 4.40!
+        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Field01, Me.Field02, Me.Field03, Me.Field04, Me.Field05, Me.Field06, Me.Field07, Me.Field08, Me.Field09, Me.Field10, Me.Field11, Me.Field12, Me.Field13, Me.Field14, Me.Field15, Me.Field16, Me.Field17, Me.Field18, Me.Field19, Me.Field20, Me.Field21, Me.Field22, Me.Field23, Me.Field24, Me.Field25, Me.Field26, Me.Field27, Me.Field28, Me.Field29, Me.Field30, Me.Field31, Me.Field32, Me.Field33, Me.Field34, Me.CaptionLabel, Me.ValueLabel, Me.picLogo, Me.txtTaxID, Me.txtAddress, Me.txtCompanySlogan, Me.txtCompanyActivity, Me.txtCompanyName, Me.lblControlNumber, Me.txtCompanyAddress, Me.txtCustomerName, Me.txtPhone, Me.txtInvoiceNumber, Me.bcInvoiceNumber, Me.txtControlNumber, Me.txtOrderNumber, Me.txtSellerCode, Me.txtSellerName, Me.txtWarehouse, Me.txtReference, Me.txtPaymentTerms, Me.txtCurrency, Me.txtDueDate, Me.txtDeliveryDate, Me.txtNotes, Me.lblDueDate, Me.lblDeliveryDate})
+        Me.PageHeader.Height = 4.62!
         Me.PageHeader.Name = "PageHeader"
         Me.Field01.Name = "Field01"
         Me.Field01.Left = 0.00!
@@ -410,104 +414,114 @@ Partial Public Class arReceiptTaxA404
         Me.txtAddress.Top = 2.64!
         Me.txtAddress.Width = 2.40!
         Me.txtAddress.Height = 0.2!
+        Me.txtCompanySlogan.Name = "txtCompanySlogan"
+        Me.txtCompanySlogan.Left = 0.00!
+        Me.txtCompanySlogan.Top = 2.86!
+        Me.txtCompanySlogan.Width = 2.40!
+        Me.txtCompanySlogan.Height = 0.2!
+        Me.txtCompanyActivity.Name = "txtCompanyActivity"
+        Me.txtCompanyActivity.Left = 2.50!
+        Me.txtCompanyActivity.Top = 2.86!
+        Me.txtCompanyActivity.Width = 2.40!
+        Me.txtCompanyActivity.Height = 0.2!
         Me.txtCompanyName.Name = "txtCompanyName"
-        Me.txtCompanyName.Left = 0.00!
+        Me.txtCompanyName.Left = 5.00!
         Me.txtCompanyName.Top = 2.86!
         Me.txtCompanyName.Width = 2.40!
         Me.txtCompanyName.Height = 0.2!
         Me.lblControlNumber.Name = "lblControlNumber"
-        Me.lblControlNumber.Left = 2.50!
-        Me.lblControlNumber.Top = 2.86!
+        Me.lblControlNumber.Left = 0.00!
+        Me.lblControlNumber.Top = 3.08!
         Me.lblControlNumber.Width = 2.40!
         Me.lblControlNumber.Height = 0.2!
         Me.txtCompanyAddress.Name = "txtCompanyAddress"
-        Me.txtCompanyAddress.Left = 5.00!
-        Me.txtCompanyAddress.Top = 2.86!
+        Me.txtCompanyAddress.Left = 2.50!
+        Me.txtCompanyAddress.Top = 3.08!
         Me.txtCompanyAddress.Width = 2.40!
         Me.txtCompanyAddress.Height = 0.2!
         Me.txtCustomerName.Name = "txtCustomerName"
-        Me.txtCustomerName.Left = 0.00!
+        Me.txtCustomerName.Left = 5.00!
         Me.txtCustomerName.Top = 3.08!
         Me.txtCustomerName.Width = 2.40!
         Me.txtCustomerName.Height = 0.2!
         Me.txtPhone.Name = "txtPhone"
-        Me.txtPhone.Left = 2.50!
-        Me.txtPhone.Top = 3.08!
+        Me.txtPhone.Left = 0.00!
+        Me.txtPhone.Top = 3.30!
         Me.txtPhone.Width = 2.40!
         Me.txtPhone.Height = 0.2!
         Me.txtInvoiceNumber.Name = "txtInvoiceNumber"
-        Me.txtInvoiceNumber.Left = 5.00!
-        Me.txtInvoiceNumber.Top = 3.08!
+        Me.txtInvoiceNumber.Left = 2.50!
+        Me.txtInvoiceNumber.Top = 3.30!
         Me.txtInvoiceNumber.Width = 2.40!
         Me.txtInvoiceNumber.Height = 0.2!
         Me.bcInvoiceNumber.Name = "bcInvoiceNumber"
-        Me.bcInvoiceNumber.Left = 0.00!
+        Me.bcInvoiceNumber.Left = 5.00!
         Me.bcInvoiceNumber.Top = 3.30!
         Me.bcInvoiceNumber.Width = 2.40!
         Me.bcInvoiceNumber.Height = 0.2!
         Me.txtControlNumber.Name = "txtControlNumber"
-        Me.txtControlNumber.Left = 2.50!
-        Me.txtControlNumber.Top = 3.30!
+        Me.txtControlNumber.Left = 0.00!
+        Me.txtControlNumber.Top = 3.52!
         Me.txtControlNumber.Width = 2.40!
         Me.txtControlNumber.Height = 0.2!
         Me.txtOrderNumber.Name = "txtOrderNumber"
-        Me.txtOrderNumber.Left = 5.00!
-        Me.txtOrderNumber.Top = 3.30!
+        Me.txtOrderNumber.Left = 2.50!
+        Me.txtOrderNumber.Top = 3.52!
         Me.txtOrderNumber.Width = 2.40!
         Me.txtOrderNumber.Height = 0.2!
         Me.txtSellerCode.Name = "txtSellerCode"
-        Me.txtSellerCode.Left = 0.00!
+        Me.txtSellerCode.Left = 5.00!
         Me.txtSellerCode.Top = 3.52!
         Me.txtSellerCode.Width = 2.40!
         Me.txtSellerCode.Height = 0.2!
         Me.txtSellerName.Name = "txtSellerName"
-        Me.txtSellerName.Left = 2.50!
-        Me.txtSellerName.Top = 3.52!
+        Me.txtSellerName.Left = 0.00!
+        Me.txtSellerName.Top = 3.74!
         Me.txtSellerName.Width = 2.40!
         Me.txtSellerName.Height = 0.2!
         Me.txtWarehouse.Name = "txtWarehouse"
-        Me.txtWarehouse.Left = 5.00!
-        Me.txtWarehouse.Top = 3.52!
+        Me.txtWarehouse.Left = 2.50!
+        Me.txtWarehouse.Top = 3.74!
         Me.txtWarehouse.Width = 2.40!
         Me.txtWarehouse.Height = 0.2!
         Me.txtReference.Name = "txtReference"
-        Me.txtReference.Left = 0.00!
+        Me.txtReference.Left = 5.00!
         Me.txtReference.Top = 3.74!
         Me.txtReference.Width = 2.40!
         Me.txtReference.Height = 0.2!
         Me.txtPaymentTerms.Name = "txtPaymentTerms"
-        Me.txtPaymentTerms.Left = 2.50!
-        Me.txtPaymentTerms.Top = 3.74!
+        Me.txtPaymentTerms.Left = 0.00!
+        Me.txtPaymentTerms.Top = 3.96!
         Me.txtPaymentTerms.Width = 2.40!
         Me.txtPaymentTerms.Height = 0.2!
         Me.txtCurrency.Name = "txtCurrency"
-        Me.txtCurrency.Left = 5.00!
-        Me.txtCurrency.Top = 3.74!
+        Me.txtCurrency.Left = 2.50!
+        Me.txtCurrency.Top = 3.96!
         Me.txtCurrency.Width = 2.40!
         Me.txtCurrency.Height = 0.2!
         Me.txtDueDate.Name = "txtDueDate"
-        Me.txtDueDate.Left = 0.00!
+        Me.txtDueDate.Left = 5.00!
         Me.txtDueDate.Top = 3.96!
         Me.txtDueDate.Width = 2.40!
         Me.txtDueDate.Height = 0.2!
         Me.txtDeliveryDate.Name = "txtDeliveryDate"
-        Me.txtDeliveryDate.Left = 2.50!
-        Me.txtDeliveryDate.Top = 3.96!
+        Me.txtDeliveryDate.Left = 0.00!
+        Me.txtDeliveryDate.Top = 4.18!
         Me.txtDeliveryDate.Width = 2.40!
         Me.txtDeliveryDate.Height = 0.2!
         Me.txtNotes.Name = "txtNotes"
-        Me.txtNotes.Left = 5.00!
-        Me.txtNotes.Top = 3.96!
+        Me.txtNotes.Left = 2.50!
+        Me.txtNotes.Top = 4.18!
         Me.txtNotes.Width = 2.40!
         Me.txtNotes.Height = 0.2!
         Me.lblDueDate.Name = "lblDueDate"
-        Me.lblDueDate.Left = 0.00!
+        Me.lblDueDate.Left = 5.00!
         Me.lblDueDate.Top = 4.18!
         Me.lblDueDate.Width = 2.40!
         Me.lblDueDate.Height = 0.2!
         Me.lblDeliveryDate.Name = "lblDeliveryDate"
-        Me.lblDeliveryDate.Left = 2.50!
-        Me.lblDeliveryDate.Top = 4.18!
+        Me.lblDeliveryDate.Left = 0.00!
+        Me.lblDeliveryDate.Top = 4.40!
         Me.lblDeliveryDate.Width = 2.40!
         Me.lblDeliveryDate.Height = 0.2!
         '
@@ -559,104 +573,104 @@ Partial Public Class arReceiptTaxA404
         '
         'PageFooter
         '
-        Me.PageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblPaymentBank, Me.lblPaymentCredit, Me.lblPaymentCash, Me.lblPaymentCheque, Me.txtBankName, Me.txtChequeNumber, Me.lblBankCaption, Me.lblChequeCaption, Me.txtInvoiceKey, Me.txtGrossAmount, Me.txtVatAmount, Me.txtNetAmount, Me.txtWithholdingAmount, Me.txtStampDutyAmount, Me.txtPayableAmount, Me.txtAmountInWords, Me.txtContact, Me.txtComments, Me.lblVatRate, Me.txtPaymentDescription, Me.txtPaymentDetails, Me.picStamp, Me.lblHeaderText, Me.lblFooterText, Me.lblDateTop, Me.lblDateBottom, Me.lblCompanyName, Me.lblReceiptNumberTop, Me.txtAlternateContact, Me.lblReceiptNumberBottom})
+        Me.PageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtInvoiceKey, Me.txtGrossAmount, Me.txtVatAmount, Me.txtNetAmount, Me.txtWithholdingAmount, Me.txtStampDutyAmount, Me.txtPayableAmount, Me.txtAmountInWords, Me.txtContact, Me.txtComments, Me.lblVatRate, Me.lblPaymentCash, Me.lblPaymentCheque, Me.lblPaymentBank, Me.lblPaymentCredit, Me.txtBankName, Me.txtChequeNumber, Me.lblBankCaption, Me.lblChequeCaption, Me.txtPaymentDescription, Me.txtPaymentDetails, Me.picStamp, Me.lblHeaderText, Me.lblFooterText, Me.lblDateTop, Me.lblDateBottom, Me.lblCompanyName, Me.lblReceiptNumberTop, Me.txtAlternateContact, Me.lblReceiptNumberBottom})
         Me.PageFooter.Height = 2.20!
         Me.PageFooter.Name = "PageFooter"
-        Me.lblPaymentBank.Name = "lblPaymentBank"
-        Me.lblPaymentBank.Left = 0.00!
-        Me.lblPaymentBank.Top = 0.00!
-        Me.lblPaymentBank.Width = 2.40!
-        Me.lblPaymentBank.Height = 0.2!
-        Me.lblPaymentCredit.Name = "lblPaymentCredit"
-        Me.lblPaymentCredit.Left = 2.50!
-        Me.lblPaymentCredit.Top = 0.00!
-        Me.lblPaymentCredit.Width = 2.40!
-        Me.lblPaymentCredit.Height = 0.2!
+        Me.txtInvoiceKey.Name = "txtInvoiceKey"
+        Me.txtInvoiceKey.Left = 0.00!
+        Me.txtInvoiceKey.Top = 0.00!
+        Me.txtInvoiceKey.Width = 2.40!
+        Me.txtInvoiceKey.Height = 0.2!
+        Me.txtGrossAmount.Name = "txtGrossAmount"
+        Me.txtGrossAmount.Left = 2.50!
+        Me.txtGrossAmount.Top = 0.00!
+        Me.txtGrossAmount.Width = 2.40!
+        Me.txtGrossAmount.Height = 0.2!
+        Me.txtVatAmount.Name = "txtVatAmount"
+        Me.txtVatAmount.Left = 5.00!
+        Me.txtVatAmount.Top = 0.00!
+        Me.txtVatAmount.Width = 2.40!
+        Me.txtVatAmount.Height = 0.2!
+        Me.txtNetAmount.Name = "txtNetAmount"
+        Me.txtNetAmount.Left = 0.00!
+        Me.txtNetAmount.Top = 0.22!
+        Me.txtNetAmount.Width = 2.40!
+        Me.txtNetAmount.Height = 0.2!
+        Me.txtWithholdingAmount.Name = "txtWithholdingAmount"
+        Me.txtWithholdingAmount.Left = 2.50!
+        Me.txtWithholdingAmount.Top = 0.22!
+        Me.txtWithholdingAmount.Width = 2.40!
+        Me.txtWithholdingAmount.Height = 0.2!
+        Me.txtStampDutyAmount.Name = "txtStampDutyAmount"
+        Me.txtStampDutyAmount.Left = 5.00!
+        Me.txtStampDutyAmount.Top = 0.22!
+        Me.txtStampDutyAmount.Width = 2.40!
+        Me.txtStampDutyAmount.Height = 0.2!
+        Me.txtPayableAmount.Name = "txtPayableAmount"
+        Me.txtPayableAmount.Left = 0.00!
+        Me.txtPayableAmount.Top = 0.44!
+        Me.txtPayableAmount.Width = 2.40!
+        Me.txtPayableAmount.Height = 0.2!
+        Me.txtAmountInWords.Name = "txtAmountInWords"
+        Me.txtAmountInWords.Left = 2.50!
+        Me.txtAmountInWords.Top = 0.44!
+        Me.txtAmountInWords.Width = 2.40!
+        Me.txtAmountInWords.Height = 0.2!
+        Me.txtContact.Name = "txtContact"
+        Me.txtContact.Left = 5.00!
+        Me.txtContact.Top = 0.44!
+        Me.txtContact.Width = 2.40!
+        Me.txtContact.Height = 0.2!
+        Me.txtComments.Name = "txtComments"
+        Me.txtComments.Left = 0.00!
+        Me.txtComments.Top = 0.66!
+        Me.txtComments.Width = 2.40!
+        Me.txtComments.Height = 0.2!
+        Me.lblVatRate.Name = "lblVatRate"
+        Me.lblVatRate.Left = 2.50!
+        Me.lblVatRate.Top = 0.66!
+        Me.lblVatRate.Width = 2.40!
+        Me.lblVatRate.Height = 0.2!
         Me.lblPaymentCash.Name = "lblPaymentCash"
         Me.lblPaymentCash.Left = 5.00!
-        Me.lblPaymentCash.Top = 0.00!
+        Me.lblPaymentCash.Top = 0.66!
         Me.lblPaymentCash.Width = 2.40!
         Me.lblPaymentCash.Height = 0.2!
         Me.lblPaymentCheque.Name = "lblPaymentCheque"
         Me.lblPaymentCheque.Left = 0.00!
-        Me.lblPaymentCheque.Top = 0.22!
+        Me.lblPaymentCheque.Top = 0.88!
         Me.lblPaymentCheque.Width = 2.40!
         Me.lblPaymentCheque.Height = 0.2!
+        Me.lblPaymentBank.Name = "lblPaymentBank"
+        Me.lblPaymentBank.Left = 2.50!
+        Me.lblPaymentBank.Top = 0.88!
+        Me.lblPaymentBank.Width = 2.40!
+        Me.lblPaymentBank.Height = 0.2!
+        Me.lblPaymentCredit.Name = "lblPaymentCredit"
+        Me.lblPaymentCredit.Left = 5.00!
+        Me.lblPaymentCredit.Top = 0.88!
+        Me.lblPaymentCredit.Width = 2.40!
+        Me.lblPaymentCredit.Height = 0.2!
         Me.txtBankName.Name = "txtBankName"
-        Me.txtBankName.Left = 2.50!
-        Me.txtBankName.Top = 0.22!
+        Me.txtBankName.Left = 0.00!
+        Me.txtBankName.Top = 1.10!
         Me.txtBankName.Width = 2.40!
         Me.txtBankName.Height = 0.2!
         Me.txtChequeNumber.Name = "txtChequeNumber"
-        Me.txtChequeNumber.Left = 5.00!
-        Me.txtChequeNumber.Top = 0.22!
+        Me.txtChequeNumber.Left = 2.50!
+        Me.txtChequeNumber.Top = 1.10!
         Me.txtChequeNumber.Width = 2.40!
         Me.txtChequeNumber.Height = 0.2!
         Me.lblBankCaption.Name = "lblBankCaption"
-        Me.lblBankCaption.Left = 0.00!
-        Me.lblBankCaption.Top = 0.44!
+        Me.lblBankCaption.Left = 5.00!
+        Me.lblBankCaption.Top = 1.10!
         Me.lblBankCaption.Width = 2.40!
         Me.lblBankCaption.Height = 0.2!
         Me.lblChequeCaption.Name = "lblChequeCaption"
-        Me.lblChequeCaption.Left = 2.50!
-        Me.lblChequeCaption.Top = 0.44!
+        Me.lblChequeCaption.Left = 0.00!
+        Me.lblChequeCaption.Top = 1.32!
         Me.lblChequeCaption.Width = 2.40!
         Me.lblChequeCaption.Height = 0.2!
-        Me.txtInvoiceKey.Name = "txtInvoiceKey"
-        Me.txtInvoiceKey.Left = 5.00!
-        Me.txtInvoiceKey.Top = 0.44!
-        Me.txtInvoiceKey.Width = 2.40!
-        Me.txtInvoiceKey.Height = 0.2!
-        Me.txtGrossAmount.Name = "txtGrossAmount"
-        Me.txtGrossAmount.Left = 0.00!
-        Me.txtGrossAmount.Top = 0.66!
-        Me.txtGrossAmount.Width = 2.40!
-        Me.txtGrossAmount.Height = 0.2!
-        Me.txtVatAmount.Name = "txtVatAmount"
-        Me.txtVatAmount.Left = 2.50!
-        Me.txtVatAmount.Top = 0.66!
-        Me.txtVatAmount.Width = 2.40!
-        Me.txtVatAmount.Height = 0.2!
-        Me.txtNetAmount.Name = "txtNetAmount"
-        Me.txtNetAmount.Left = 5.00!
-        Me.txtNetAmount.Top = 0.66!
-        Me.txtNetAmount.Width = 2.40!
-        Me.txtNetAmount.Height = 0.2!
-        Me.txtWithholdingAmount.Name = "txtWithholdingAmount"
-        Me.txtWithholdingAmount.Left = 0.00!
-        Me.txtWithholdingAmount.Top = 0.88!
-        Me.txtWithholdingAmount.Width = 2.40!
-        Me.txtWithholdingAmount.Height = 0.2!
-        Me.txtStampDutyAmount.Name = "txtStampDutyAmount"
-        Me.txtStampDutyAmount.Left = 2.50!
-        Me.txtStampDutyAmount.Top = 0.88!
-        Me.txtStampDutyAmount.Width = 2.40!
-        Me.txtStampDutyAmount.Height = 0.2!
-        Me.txtPayableAmount.Name = "txtPayableAmount"
-        Me.txtPayableAmount.Left = 5.00!
-        Me.txtPayableAmount.Top = 0.88!
-        Me.txtPayableAmount.Width = 2.40!
-        Me.txtPayableAmount.Height = 0.2!
-        Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 0.00!
-        Me.txtAmountInWords.Top = 1.10!
-        Me.txtAmountInWords.Width = 2.40!
-        Me.txtAmountInWords.Height = 0.2!
-        Me.txtContact.Name = "txtContact"
-        Me.txtContact.Left = 2.50!
-        Me.txtContact.Top = 1.10!
-        Me.txtContact.Width = 2.40!
-        Me.txtContact.Height = 0.2!
-        Me.txtComments.Name = "txtComments"
-        Me.txtComments.Left = 5.00!
-        Me.txtComments.Top = 1.10!
-        Me.txtComments.Width = 2.40!
-        Me.txtComments.Height = 0.2!
-        Me.lblVatRate.Name = "lblVatRate"
-        Me.lblVatRate.Left = 0.00!
-        Me.lblVatRate.Top = 1.32!
-        Me.lblVatRate.Width = 2.40!
-        Me.lblVatRate.Height = 0.2!
         Me.txtPaymentDescription.Name = "txtPaymentDescription"
         Me.txtPaymentDescription.Left = 2.50!
         Me.txtPaymentDescription.Top = 1.32!

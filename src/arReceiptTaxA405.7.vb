@@ -76,14 +76,14 @@ Partial Public Class arReceiptTaxA405
             ' branches subtract the same number.
             Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboCopy) - ResourceReader.ReadInt32(260516)
                 Case 0
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260520), ResourceReader.ReadInt32(260524)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260528)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260532))
                 Case 1
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260536), ResourceReader.ReadInt32(260540)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326111))
@@ -98,21 +98,21 @@ Partial Public Class arReceiptTaxA405
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260552), ResourceReader.ReadInt32(260556)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260560))
                 Case 3
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260564), ResourceReader.ReadInt32(260568)))
                     ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260572)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260576))
                 Case 4
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260580), ResourceReader.ReadInt32(260584)))
                     ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260588)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260592))
                 Case 5
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260596), ResourceReader.ReadInt32(260600)))
@@ -123,7 +123,7 @@ Partial Public Class arReceiptTaxA405
 
         ' lblOrderNo is only changed when the test holds. Nothing here sets it back, so its state
         ' carries over to later passes.
-        flag = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNumber), "", ResourceReader.ReadInt32(260612) <> 0) = ResourceReader.ReadInt32(260616)
+        flag = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber), "", ResourceReader.ReadInt32(260612) <> 0) = ResourceReader.ReadInt32(260616)
         If flag Then Holder009.Apply(lblOrderNo, ResourceReader.ReadInt32(260620) <> 0)
         ' VB And does not short-circuit. The txtReference comparison runs even when _loadTokenId
         ' does not match, and comparison binds tighter than And, so this reads as (token test) And
@@ -324,7 +324,7 @@ Partial Public Class arReceiptTaxA405
         ' txtClientRepeat gets the same client text through ClosingHolder rather than
         ' ProtectedSelfHolder040.
         ClosingHolder.Apply(txtClientRepeat, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
-        ProtectedSelfHolder040.Apply(txtOrderNo, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtOrderNumber)))
+        ProtectedSelfHolder040.Apply(txtOrderNo, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtPONumber)))
         ' The customer code is cleared explicitly when the test fails. This keeps a code from an
         ' earlier pass from staying on the page.
         check = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm._customerIdTextBox), ResourceReader.ReadInt32(261112), ResourceReader.ReadInt32(261116) <> 0)
@@ -345,7 +345,7 @@ Partial Public Class arReceiptTaxA405
         ' The due date goes through more conversions before formatting than the delivery date
         ' does. Each one formats with its own argument read at run time.
         ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm._dateDuePicker)))), ResourceReader.ReadInt32(261128))))
-        ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDeliveryDate), ResourceReader.ReadInt32(261132))))
+        ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpShipDate), ResourceReader.ReadInt32(261132))))
         ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", Holder045.Apply(invoiceForm._remarkTextBox)))
 
         ' Each checkbox chooses between two flags read at run time. The true and false branches

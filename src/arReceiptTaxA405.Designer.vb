@@ -1,6 +1,7 @@
 Partial Public Class arReceiptTaxA405
     Inherits DataDynamics.ActiveReports.ActiveReport
-    Friend WithEvents lblReceivedFrom As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtSubTitle As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCopyNote As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TxtCampo01 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TxtCampo02 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TxtCampo03 As DataDynamics.ActiveReports.TextBox
@@ -50,10 +51,10 @@ Partial Public Class arReceiptTaxA405
     Friend WithEvents lblPhone As DataDynamics.ActiveReports.Label
     Friend WithEvents lblDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCompanyName As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblReceivedFrom As DataDynamics.ActiveReports.Label
     Friend WithEvents txtPayer As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblPayerCaption As DataDynamics.ActiveReports.Label
     Friend WithEvents txtTitle As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents txtOrderNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblOrderNo As DataDynamics.ActiveReports.Label
     Friend WithEvents txtDocumentRef As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
@@ -106,8 +107,9 @@ Partial Public Class arReceiptTaxA405
         Me.TxtTitulo = New DataDynamics.ActiveReports.TextBox()
         Me.LblReferencia = New DataDynamics.ActiveReports.Label()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
+        Me.txtSubTitle = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCopyNote = New DataDynamics.ActiveReports.TextBox()
         Me.txtTitle = New DataDynamics.ActiveReports.TextBox()
-        Me.txtOrderNumber = New DataDynamics.ActiveReports.TextBox()
         Me.lblOrderNo = New DataDynamics.ActiveReports.Label()
         Me.txtDocumentRef = New DataDynamics.ActiveReports.TextBox()
         Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
@@ -137,7 +139,6 @@ Partial Public Class arReceiptTaxA405
         Me.TxtSumCant = New DataDynamics.ActiveReports.TextBox()
         Me.TxtUnidProd = New DataDynamics.ActiveReports.TextBox()
         Me.TxtCodProd = New DataDynamics.ActiveReports.TextBox()
-        Me.lblReceivedFrom = New DataDynamics.ActiveReports.Label()
         Me.txtReceiptNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtDeduction1 = New DataDynamics.ActiveReports.TextBox()
@@ -154,13 +155,14 @@ Partial Public Class arReceiptTaxA405
         Me.lblPhone = New DataDynamics.ActiveReports.Label()
         Me.lblDate = New DataDynamics.ActiveReports.Label()
         Me.lblCompanyName = New DataDynamics.ActiveReports.Label()
+        Me.lblReceivedFrom = New DataDynamics.ActiveReports.Label()
         Me.txtPayer = New DataDynamics.ActiveReports.TextBox()
         Me.lblPayerCaption = New DataDynamics.ActiveReports.Label()
         '
         'PageHeaderSection
         '
-        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TxtCampo01, Me.TxtCampo02, Me.TxtCampo03, Me.TxtCampo04, Me.TxtCampo05, Me.TxtCampo06, Me.TxtCampo07, Me.TxtCampo08, Me.TxtCampo09, Me.TxtCampo10, Me.TxtCampo11, Me.TxtCampo12, Me.TxtCampo13, Me.TxtCampo14, Me.TxtCampo15, Me.TxtCampo16, Me.TxtCampo17, Me.TxtCampo18, Me.TxtCampo19, Me.TxtCampo20, Me.TxtCampo21, Me.TxtCampoDetalle, Me.TxtTitulo, Me.LblReferencia, Me.picLogo, Me.txtTitle, Me.txtOrderNumber, Me.lblOrderNo, Me.txtDocumentRef, Me.txtCompanyName, Me.txtAddress, Me.txtContact, Me.txtFooter, Me.txtClient, Me.txtClientRepeat, Me.txtOrderNo, Me.txtClientCode, Me.txtClientCity, Me.txtClientZip, Me.txtClientStreet, Me.txtClientAddress, Me.txtVatNumber, Me.txtPaymentTerms, Me.txtDueDate, Me.txtDeliveryDate, Me.txtRemarks, Me.lblDueDate, Me.lblDeliveryDate})
-        Me.PageHeaderSection.Height = 3.52!
+        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TxtCampo01, Me.TxtCampo02, Me.TxtCampo03, Me.TxtCampo04, Me.TxtCampo05, Me.TxtCampo06, Me.TxtCampo07, Me.TxtCampo08, Me.TxtCampo09, Me.TxtCampo10, Me.TxtCampo11, Me.TxtCampo12, Me.TxtCampo13, Me.TxtCampo14, Me.TxtCampo15, Me.TxtCampo16, Me.TxtCampo17, Me.TxtCampo18, Me.TxtCampo19, Me.TxtCampo20, Me.TxtCampo21, Me.TxtCampoDetalle, Me.TxtTitulo, Me.LblReferencia, Me.picLogo, Me.txtSubTitle, Me.txtCopyNote, Me.txtTitle, Me.lblOrderNo, Me.txtDocumentRef, Me.txtCompanyName, Me.txtAddress, Me.txtContact, Me.txtFooter, Me.txtClient, Me.txtClientRepeat, Me.txtOrderNo, Me.txtClientCode, Me.txtClientCity, Me.txtClientZip, Me.txtClientStreet, Me.txtClientAddress, Me.txtVatNumber, Me.txtPaymentTerms, Me.txtDueDate, Me.txtDeliveryDate, Me.txtRemarks, Me.lblDueDate, Me.lblDeliveryDate})
+        Me.PageHeaderSection.Height = 3.74!
         Me.PageHeaderSection.Name = "PageHeaderSection"
         Me.TxtCampo01.Name = "TxtCampo01"
         Me.TxtCampo01.Left = 0.00!
@@ -287,119 +289,124 @@ Partial Public Class arReceiptTaxA405
         Me.picLogo.Top = 1.76!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
+        Me.txtSubTitle.Name = "txtSubTitle"
+        Me.txtSubTitle.Left = 2.50!
+        Me.txtSubTitle.Top = 1.76!
+        Me.txtSubTitle.Width = 2.40!
+        Me.txtSubTitle.Height = 0.2!
+        Me.txtCopyNote.Name = "txtCopyNote"
+        Me.txtCopyNote.Left = 5.00!
+        Me.txtCopyNote.Top = 1.76!
+        Me.txtCopyNote.Width = 2.40!
+        Me.txtCopyNote.Height = 0.2!
         Me.txtTitle.Name = "txtTitle"
-        Me.txtTitle.Left = 2.50!
-        Me.txtTitle.Top = 1.76!
+        Me.txtTitle.Left = 0.00!
+        Me.txtTitle.Top = 1.98!
         Me.txtTitle.Width = 2.40!
         Me.txtTitle.Height = 0.2!
-        Me.txtOrderNumber.Name = "txtOrderNumber"
-        Me.txtOrderNumber.Left = 5.00!
-        Me.txtOrderNumber.Top = 1.76!
-        Me.txtOrderNumber.Width = 2.40!
-        Me.txtOrderNumber.Height = 0.2!
         Me.lblOrderNo.Name = "lblOrderNo"
-        Me.lblOrderNo.Left = 0.00!
+        Me.lblOrderNo.Left = 2.50!
         Me.lblOrderNo.Top = 1.98!
         Me.lblOrderNo.Width = 2.40!
         Me.lblOrderNo.Height = 0.2!
         Me.txtDocumentRef.Name = "txtDocumentRef"
-        Me.txtDocumentRef.Left = 2.50!
+        Me.txtDocumentRef.Left = 5.00!
         Me.txtDocumentRef.Top = 1.98!
         Me.txtDocumentRef.Width = 2.40!
         Me.txtDocumentRef.Height = 0.2!
         Me.txtCompanyName.Name = "txtCompanyName"
-        Me.txtCompanyName.Left = 5.00!
-        Me.txtCompanyName.Top = 1.98!
+        Me.txtCompanyName.Left = 0.00!
+        Me.txtCompanyName.Top = 2.20!
         Me.txtCompanyName.Width = 2.40!
         Me.txtCompanyName.Height = 0.2!
         Me.txtAddress.Name = "txtAddress"
-        Me.txtAddress.Left = 0.00!
+        Me.txtAddress.Left = 2.50!
         Me.txtAddress.Top = 2.20!
         Me.txtAddress.Width = 2.40!
         Me.txtAddress.Height = 0.2!
         Me.txtContact.Name = "txtContact"
-        Me.txtContact.Left = 2.50!
+        Me.txtContact.Left = 5.00!
         Me.txtContact.Top = 2.20!
         Me.txtContact.Width = 2.40!
         Me.txtContact.Height = 0.2!
         Me.txtFooter.Name = "txtFooter"
-        Me.txtFooter.Left = 5.00!
-        Me.txtFooter.Top = 2.20!
+        Me.txtFooter.Left = 0.00!
+        Me.txtFooter.Top = 2.42!
         Me.txtFooter.Width = 2.40!
         Me.txtFooter.Height = 0.2!
         Me.txtClient.Name = "txtClient"
-        Me.txtClient.Left = 0.00!
+        Me.txtClient.Left = 2.50!
         Me.txtClient.Top = 2.42!
         Me.txtClient.Width = 2.40!
         Me.txtClient.Height = 0.2!
         Me.txtClientRepeat.Name = "txtClientRepeat"
-        Me.txtClientRepeat.Left = 2.50!
+        Me.txtClientRepeat.Left = 5.00!
         Me.txtClientRepeat.Top = 2.42!
         Me.txtClientRepeat.Width = 2.40!
         Me.txtClientRepeat.Height = 0.2!
         Me.txtOrderNo.Name = "txtOrderNo"
-        Me.txtOrderNo.Left = 5.00!
-        Me.txtOrderNo.Top = 2.42!
+        Me.txtOrderNo.Left = 0.00!
+        Me.txtOrderNo.Top = 2.64!
         Me.txtOrderNo.Width = 2.40!
         Me.txtOrderNo.Height = 0.2!
         Me.txtClientCode.Name = "txtClientCode"
-        Me.txtClientCode.Left = 0.00!
+        Me.txtClientCode.Left = 2.50!
         Me.txtClientCode.Top = 2.64!
         Me.txtClientCode.Width = 2.40!
         Me.txtClientCode.Height = 0.2!
         Me.txtClientCity.Name = "txtClientCity"
-        Me.txtClientCity.Left = 2.50!
+        Me.txtClientCity.Left = 5.00!
         Me.txtClientCity.Top = 2.64!
         Me.txtClientCity.Width = 2.40!
         Me.txtClientCity.Height = 0.2!
         Me.txtClientZip.Name = "txtClientZip"
-        Me.txtClientZip.Left = 5.00!
-        Me.txtClientZip.Top = 2.64!
+        Me.txtClientZip.Left = 0.00!
+        Me.txtClientZip.Top = 2.86!
         Me.txtClientZip.Width = 2.40!
         Me.txtClientZip.Height = 0.2!
         Me.txtClientStreet.Name = "txtClientStreet"
-        Me.txtClientStreet.Left = 0.00!
+        Me.txtClientStreet.Left = 2.50!
         Me.txtClientStreet.Top = 2.86!
         Me.txtClientStreet.Width = 2.40!
         Me.txtClientStreet.Height = 0.2!
         Me.txtClientAddress.Name = "txtClientAddress"
-        Me.txtClientAddress.Left = 2.50!
+        Me.txtClientAddress.Left = 5.00!
         Me.txtClientAddress.Top = 2.86!
         Me.txtClientAddress.Width = 2.40!
         Me.txtClientAddress.Height = 0.2!
         Me.txtVatNumber.Name = "txtVatNumber"
-        Me.txtVatNumber.Left = 5.00!
-        Me.txtVatNumber.Top = 2.86!
+        Me.txtVatNumber.Left = 0.00!
+        Me.txtVatNumber.Top = 3.08!
         Me.txtVatNumber.Width = 2.40!
         Me.txtVatNumber.Height = 0.2!
         Me.txtPaymentTerms.Name = "txtPaymentTerms"
-        Me.txtPaymentTerms.Left = 0.00!
+        Me.txtPaymentTerms.Left = 2.50!
         Me.txtPaymentTerms.Top = 3.08!
         Me.txtPaymentTerms.Width = 2.40!
         Me.txtPaymentTerms.Height = 0.2!
         Me.txtDueDate.Name = "txtDueDate"
-        Me.txtDueDate.Left = 2.50!
+        Me.txtDueDate.Left = 5.00!
         Me.txtDueDate.Top = 3.08!
         Me.txtDueDate.Width = 2.40!
         Me.txtDueDate.Height = 0.2!
         Me.txtDeliveryDate.Name = "txtDeliveryDate"
-        Me.txtDeliveryDate.Left = 5.00!
-        Me.txtDeliveryDate.Top = 3.08!
+        Me.txtDeliveryDate.Left = 0.00!
+        Me.txtDeliveryDate.Top = 3.30!
         Me.txtDeliveryDate.Width = 2.40!
         Me.txtDeliveryDate.Height = 0.2!
         Me.txtRemarks.Name = "txtRemarks"
-        Me.txtRemarks.Left = 0.00!
+        Me.txtRemarks.Left = 2.50!
         Me.txtRemarks.Top = 3.30!
         Me.txtRemarks.Width = 2.40!
         Me.txtRemarks.Height = 0.2!
         Me.lblDueDate.Name = "lblDueDate"
-        Me.lblDueDate.Left = 2.50!
+        Me.lblDueDate.Left = 5.00!
         Me.lblDueDate.Top = 3.30!
         Me.lblDueDate.Width = 2.40!
         Me.lblDueDate.Height = 0.2!
         Me.lblDeliveryDate.Name = "lblDeliveryDate"
-        Me.lblDeliveryDate.Left = 5.00!
-        Me.lblDeliveryDate.Top = 3.30!
+        Me.lblDeliveryDate.Left = 0.00!
+        Me.lblDeliveryDate.Top = 3.52!
         Me.lblDeliveryDate.Width = 2.40!
         Me.lblDeliveryDate.Height = 0.2!
         '
@@ -451,94 +458,94 @@ Partial Public Class arReceiptTaxA405
         '
         '_pageFooter1
         '
-        Me._pageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblReceivedFrom, Me.txtReceiptNumber, Me.txtAmount, Me.txtDeduction1, Me.txtNetAmount, Me.txtDeduction2, Me.txtDeduction3, Me.txtTotalAmount, Me.txtAmountInWords, Me.txtTaxId, Me.txtNotes, Me.lblAmountCaption, Me.picStamp, Me.lblAddress, Me.lblPhone, Me.lblDate, Me.lblCompanyName, Me.txtPayer, Me.lblPayerCaption})
+        Me._pageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtReceiptNumber, Me.txtAmount, Me.txtDeduction1, Me.txtNetAmount, Me.txtDeduction2, Me.txtDeduction3, Me.txtTotalAmount, Me.txtAmountInWords, Me.txtTaxId, Me.txtNotes, Me.lblAmountCaption, Me.picStamp, Me.lblAddress, Me.lblPhone, Me.lblDate, Me.lblCompanyName, Me.lblReceivedFrom, Me.txtPayer, Me.lblPayerCaption})
         Me._pageFooter1.Height = 1.54!
         Me._pageFooter1.Name = "_pageFooter1"
-        Me.lblReceivedFrom.Name = "lblReceivedFrom"
-        Me.lblReceivedFrom.Left = 0.00!
-        Me.lblReceivedFrom.Top = 0.00!
-        Me.lblReceivedFrom.Width = 2.40!
-        Me.lblReceivedFrom.Height = 0.2!
         Me.txtReceiptNumber.Name = "txtReceiptNumber"
-        Me.txtReceiptNumber.Left = 2.50!
+        Me.txtReceiptNumber.Left = 0.00!
         Me.txtReceiptNumber.Top = 0.00!
         Me.txtReceiptNumber.Width = 2.40!
         Me.txtReceiptNumber.Height = 0.2!
         Me.txtAmount.Name = "txtAmount"
-        Me.txtAmount.Left = 5.00!
+        Me.txtAmount.Left = 2.50!
         Me.txtAmount.Top = 0.00!
         Me.txtAmount.Width = 2.40!
         Me.txtAmount.Height = 0.2!
         Me.txtDeduction1.Name = "txtDeduction1"
-        Me.txtDeduction1.Left = 0.00!
-        Me.txtDeduction1.Top = 0.22!
+        Me.txtDeduction1.Left = 5.00!
+        Me.txtDeduction1.Top = 0.00!
         Me.txtDeduction1.Width = 2.40!
         Me.txtDeduction1.Height = 0.2!
         Me.txtNetAmount.Name = "txtNetAmount"
-        Me.txtNetAmount.Left = 2.50!
+        Me.txtNetAmount.Left = 0.00!
         Me.txtNetAmount.Top = 0.22!
         Me.txtNetAmount.Width = 2.40!
         Me.txtNetAmount.Height = 0.2!
         Me.txtDeduction2.Name = "txtDeduction2"
-        Me.txtDeduction2.Left = 5.00!
+        Me.txtDeduction2.Left = 2.50!
         Me.txtDeduction2.Top = 0.22!
         Me.txtDeduction2.Width = 2.40!
         Me.txtDeduction2.Height = 0.2!
         Me.txtDeduction3.Name = "txtDeduction3"
-        Me.txtDeduction3.Left = 0.00!
-        Me.txtDeduction3.Top = 0.44!
+        Me.txtDeduction3.Left = 5.00!
+        Me.txtDeduction3.Top = 0.22!
         Me.txtDeduction3.Width = 2.40!
         Me.txtDeduction3.Height = 0.2!
         Me.txtTotalAmount.Name = "txtTotalAmount"
-        Me.txtTotalAmount.Left = 2.50!
+        Me.txtTotalAmount.Left = 0.00!
         Me.txtTotalAmount.Top = 0.44!
         Me.txtTotalAmount.Width = 2.40!
         Me.txtTotalAmount.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 5.00!
+        Me.txtAmountInWords.Left = 2.50!
         Me.txtAmountInWords.Top = 0.44!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
         Me.txtTaxId.Name = "txtTaxId"
-        Me.txtTaxId.Left = 0.00!
-        Me.txtTaxId.Top = 0.66!
+        Me.txtTaxId.Left = 5.00!
+        Me.txtTaxId.Top = 0.44!
         Me.txtTaxId.Width = 2.40!
         Me.txtTaxId.Height = 0.2!
         Me.txtNotes.Name = "txtNotes"
-        Me.txtNotes.Left = 2.50!
+        Me.txtNotes.Left = 0.00!
         Me.txtNotes.Top = 0.66!
         Me.txtNotes.Width = 2.40!
         Me.txtNotes.Height = 0.2!
         Me.lblAmountCaption.Name = "lblAmountCaption"
-        Me.lblAmountCaption.Left = 5.00!
+        Me.lblAmountCaption.Left = 2.50!
         Me.lblAmountCaption.Top = 0.66!
         Me.lblAmountCaption.Width = 2.40!
         Me.lblAmountCaption.Height = 0.2!
         Me.picStamp.Name = "picStamp"
-        Me.picStamp.Left = 0.00!
-        Me.picStamp.Top = 0.88!
+        Me.picStamp.Left = 5.00!
+        Me.picStamp.Top = 0.66!
         Me.picStamp.Width = 2.40!
         Me.picStamp.Height = 0.2!
         Me.lblAddress.Name = "lblAddress"
-        Me.lblAddress.Left = 2.50!
+        Me.lblAddress.Left = 0.00!
         Me.lblAddress.Top = 0.88!
         Me.lblAddress.Width = 2.40!
         Me.lblAddress.Height = 0.2!
         Me.lblPhone.Name = "lblPhone"
-        Me.lblPhone.Left = 5.00!
+        Me.lblPhone.Left = 2.50!
         Me.lblPhone.Top = 0.88!
         Me.lblPhone.Width = 2.40!
         Me.lblPhone.Height = 0.2!
         Me.lblDate.Name = "lblDate"
-        Me.lblDate.Left = 0.00!
-        Me.lblDate.Top = 1.10!
+        Me.lblDate.Left = 5.00!
+        Me.lblDate.Top = 0.88!
         Me.lblDate.Width = 2.40!
         Me.lblDate.Height = 0.2!
         Me.lblCompanyName.Name = "lblCompanyName"
-        Me.lblCompanyName.Left = 2.50!
+        Me.lblCompanyName.Left = 0.00!
         Me.lblCompanyName.Top = 1.10!
         Me.lblCompanyName.Width = 2.40!
         Me.lblCompanyName.Height = 0.2!
+        Me.lblReceivedFrom.Name = "lblReceivedFrom"
+        Me.lblReceivedFrom.Left = 2.50!
+        Me.lblReceivedFrom.Top = 1.10!
+        Me.lblReceivedFrom.Width = 2.40!
+        Me.lblReceivedFrom.Height = 0.2!
         Me.txtPayer.Name = "txtPayer"
         Me.txtPayer.Left = 5.00!
         Me.txtPayer.Top = 1.10!

@@ -41,7 +41,7 @@ Partial Public Class arReceiptTaxA406
                 TextSetter.Invoke(LblDescription, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(detailForm.DescriptionTextBox), StringTable2.GetString(10647)))
                 ProtectedSelfHolder040.Invoke(TxtTax1, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm._vatTextBox)), StringTable2.GetString(9062)))
                 ProtectedSelfHolder040.Invoke(TxtTax2, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.txtOtherTaxAmount)), StringTable2.GetString(9062)))
-                condition = ReceiptHolder.Invoke(detailForm.cboReceiptType) = ResourceReader.ReadInt32(263996)
+                condition = ReceiptHolder.Invoke(detailForm.cmbInvoiceType) = ResourceReader.ReadInt32(263996)
                 If condition Then
                     ' The net amount is worked from the text already written to the discount and
                     ' tax boxes, so those boxes must be filled first. For example, gross 1000,

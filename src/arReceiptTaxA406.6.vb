@@ -23,7 +23,7 @@ Partial Public Class arReceiptTaxA406
         'Selon module
         If g Then
             'Designation
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboModel) - ResourceReader.ReadInt32(264056)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._printFormatComboBox) - ResourceReader.ReadInt32(264056)
                 ' The combo value minus a stored offset selects the case. A result outside 0 to 5
                 ' matches no case, so title, description, code and font are not set by this block
                 ' at all.
@@ -81,12 +81,12 @@ Partial Public Class arReceiptTaxA406
         Else
 
             'Designation
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboModel) - ResourceReader.ReadInt32(264152)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._printFormatComboBox) - ResourceReader.ReadInt32(264152)
                 ' In this branch every case except 2 takes the title from the form's
                 ' txtDesignation. Case 2 keeps the fixed title and description used in the other
                 ' branch.
                 Case 0
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264156), CType(ResourceReader.ReadInt32(264160), FontStyle)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
@@ -94,7 +94,7 @@ Partial Public Class arReceiptTaxA406
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264168), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 1
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264172), CType(ResourceReader.ReadInt32(264176), FontStyle)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326111))
@@ -109,7 +109,7 @@ Partial Public Class arReceiptTaxA406
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264196), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 3
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264200), CType(ResourceReader.ReadInt32(264204), FontStyle)))
@@ -117,7 +117,7 @@ Partial Public Class arReceiptTaxA406
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264212), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 4
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264216), CType(ResourceReader.ReadInt32(264220), FontStyle)))
@@ -125,7 +125,7 @@ Partial Public Class arReceiptTaxA406
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264228), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 5
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264232), CType(ResourceReader.ReadInt32(264236), FontStyle)))

@@ -100,6 +100,9 @@ Partial Public Class arReceiptTaxA406
     Private _lineIndex As Integer
     Private _sourceIndex As Integer
 
+    Friend WithEvents txtCodeProduct As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtPrestationTitleProduct As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDescriptionProduct As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtClientInfo As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtFax As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPat As DataDynamics.ActiveReports.TextBox
@@ -215,6 +218,9 @@ Partial Public Class arReceiptTaxA406
         Me.txtLigneInfo = New DataDynamics.ActiveReports.TextBox()
         Me.TxtAmountInWords = New DataDynamics.ActiveReports.TextBox()
         Me.txtAddress = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCodeProduct = New DataDynamics.ActiveReports.TextBox()
+        Me.txtPrestationTitleProduct = New DataDynamics.ActiveReports.TextBox()
+        Me.txtDescriptionProduct = New DataDynamics.ActiveReports.TextBox()
         Me.lblReference = New DataDynamics.ActiveReports.Label()
         Me.txtReceiptTitle = New DataDynamics.ActiveReports.TextBox()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
@@ -264,8 +270,8 @@ Partial Public Class arReceiptTaxA406
         '
         'PageHeaderBand
         '
-        Me.PageHeaderBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtClientInfo, Me.txtFax, Me.txtPat, Me.txtTel, Me.txtINPE, Me.txtRestDocNo, Me.txtAdherent, Me.txtInsName, Me.txtGroupNo, Me.txtClientAdd1, Me.txtClientAdd2, Me.txtClientZip, Me.txtClientCity, Me.txtFinalDelta, Me.txtFinalOutOfDelta, Me.txtFinalTotal, Me.txtFinalPercOOP, Me.txtFinalPercOOPDiscount, Me.txtFinalSubTotal, Me.txtFinalTotalHT, Me.txtFinalTVA, Me.txtFinalTotalDiscount, Me.txtFinalTotalCheque, Me.txtFinalTotalTTC, Me.txtFinalTotalNet, Me.txtFinalTVAHT, Me.txtFinalTTCTVA, Me.txtFinalTVATaux, Me.txtFinalTVATTC, Me.txtFinalCheque, Me.txtLigneInfo, Me.TxtAmountInWords, Me.txtAddress, Me.lblReference, Me.txtReceiptTitle, Me.picLogo, Me.txtCompanyName, Me.txtCompanyContact, Me.txtCompanyId, Me.txtClientName, Me.lblClientName, Me.txtReferenceValue, Me.txtCivility, Me.txtClientAddress, Me.txtClientAddress2, Me.txtClientZipCode, Me.txtAddressOther, Me.txtClientCountry, Me.txtPaymentDate, Me.txtReceiptDate, Me.lblPaymentDate, Me.lblReceiptDate})
-        Me.PageHeaderBand.Height = 3.96!
+        Me.PageHeaderBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtClientInfo, Me.txtFax, Me.txtPat, Me.txtTel, Me.txtINPE, Me.txtRestDocNo, Me.txtAdherent, Me.txtInsName, Me.txtGroupNo, Me.txtClientAdd1, Me.txtClientAdd2, Me.txtClientZip, Me.txtClientCity, Me.txtFinalDelta, Me.txtFinalOutOfDelta, Me.txtFinalTotal, Me.txtFinalPercOOP, Me.txtFinalPercOOPDiscount, Me.txtFinalSubTotal, Me.txtFinalTotalHT, Me.txtFinalTVA, Me.txtFinalTotalDiscount, Me.txtFinalTotalCheque, Me.txtFinalTotalTTC, Me.txtFinalTotalNet, Me.txtFinalTVAHT, Me.txtFinalTTCTVA, Me.txtFinalTVATaux, Me.txtFinalTVATTC, Me.txtFinalCheque, Me.txtLigneInfo, Me.TxtAmountInWords, Me.txtAddress, Me.txtCodeProduct, Me.txtPrestationTitleProduct, Me.txtDescriptionProduct, Me.lblReference, Me.txtReceiptTitle, Me.picLogo, Me.txtCompanyName, Me.txtCompanyContact, Me.txtCompanyId, Me.txtClientName, Me.lblClientName, Me.txtReferenceValue, Me.txtCivility, Me.txtClientAddress, Me.txtClientAddress2, Me.txtClientZipCode, Me.txtAddressOther, Me.txtClientCountry, Me.txtPaymentDate, Me.txtReceiptDate, Me.lblPaymentDate, Me.lblReceiptDate})
+        Me.PageHeaderBand.Height = 4.18!
         Me.PageHeaderBand.Name = "PageHeaderBand"
         Me.txtClientInfo.Name = "txtClientInfo"
         Me.txtClientInfo.Left = 0.00!
@@ -432,99 +438,114 @@ Partial Public Class arReceiptTaxA406
         Me.txtAddress.Top = 2.20!
         Me.txtAddress.Width = 2.40!
         Me.txtAddress.Height = 0.2!
+        Me.txtCodeProduct.Name = "txtCodeProduct"
+        Me.txtCodeProduct.Left = 0.00!
+        Me.txtCodeProduct.Top = 2.42!
+        Me.txtCodeProduct.Width = 2.40!
+        Me.txtCodeProduct.Height = 0.2!
+        Me.txtPrestationTitleProduct.Name = "txtPrestationTitleProduct"
+        Me.txtPrestationTitleProduct.Left = 2.50!
+        Me.txtPrestationTitleProduct.Top = 2.42!
+        Me.txtPrestationTitleProduct.Width = 2.40!
+        Me.txtPrestationTitleProduct.Height = 0.2!
+        Me.txtDescriptionProduct.Name = "txtDescriptionProduct"
+        Me.txtDescriptionProduct.Left = 5.00!
+        Me.txtDescriptionProduct.Top = 2.42!
+        Me.txtDescriptionProduct.Width = 2.40!
+        Me.txtDescriptionProduct.Height = 0.2!
         Me.lblReference.Name = "lblReference"
         Me.lblReference.Left = 0.00!
-        Me.lblReference.Top = 2.42!
+        Me.lblReference.Top = 2.64!
         Me.lblReference.Width = 2.40!
         Me.lblReference.Height = 0.2!
         Me.txtReceiptTitle.Name = "txtReceiptTitle"
         Me.txtReceiptTitle.Left = 2.50!
-        Me.txtReceiptTitle.Top = 2.42!
+        Me.txtReceiptTitle.Top = 2.64!
         Me.txtReceiptTitle.Width = 2.40!
         Me.txtReceiptTitle.Height = 0.2!
         Me.picLogo.Name = "picLogo"
         Me.picLogo.Left = 5.00!
-        Me.picLogo.Top = 2.42!
+        Me.picLogo.Top = 2.64!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.txtCompanyName.Name = "txtCompanyName"
         Me.txtCompanyName.Left = 0.00!
-        Me.txtCompanyName.Top = 2.64!
+        Me.txtCompanyName.Top = 2.86!
         Me.txtCompanyName.Width = 2.40!
         Me.txtCompanyName.Height = 0.2!
         Me.txtCompanyContact.Name = "txtCompanyContact"
         Me.txtCompanyContact.Left = 2.50!
-        Me.txtCompanyContact.Top = 2.64!
+        Me.txtCompanyContact.Top = 2.86!
         Me.txtCompanyContact.Width = 2.40!
         Me.txtCompanyContact.Height = 0.2!
         Me.txtCompanyId.Name = "txtCompanyId"
         Me.txtCompanyId.Left = 5.00!
-        Me.txtCompanyId.Top = 2.64!
+        Me.txtCompanyId.Top = 2.86!
         Me.txtCompanyId.Width = 2.40!
         Me.txtCompanyId.Height = 0.2!
         Me.txtClientName.Name = "txtClientName"
         Me.txtClientName.Left = 0.00!
-        Me.txtClientName.Top = 2.86!
+        Me.txtClientName.Top = 3.08!
         Me.txtClientName.Width = 2.40!
         Me.txtClientName.Height = 0.2!
         Me.lblClientName.Name = "lblClientName"
         Me.lblClientName.Left = 2.50!
-        Me.lblClientName.Top = 2.86!
+        Me.lblClientName.Top = 3.08!
         Me.lblClientName.Width = 2.40!
         Me.lblClientName.Height = 0.2!
         Me.txtReferenceValue.Name = "txtReferenceValue"
         Me.txtReferenceValue.Left = 5.00!
-        Me.txtReferenceValue.Top = 2.86!
+        Me.txtReferenceValue.Top = 3.08!
         Me.txtReferenceValue.Width = 2.40!
         Me.txtReferenceValue.Height = 0.2!
         Me.txtCivility.Name = "txtCivility"
         Me.txtCivility.Left = 0.00!
-        Me.txtCivility.Top = 3.08!
+        Me.txtCivility.Top = 3.30!
         Me.txtCivility.Width = 2.40!
         Me.txtCivility.Height = 0.2!
         Me.txtClientAddress.Name = "txtClientAddress"
         Me.txtClientAddress.Left = 2.50!
-        Me.txtClientAddress.Top = 3.08!
+        Me.txtClientAddress.Top = 3.30!
         Me.txtClientAddress.Width = 2.40!
         Me.txtClientAddress.Height = 0.2!
         Me.txtClientAddress2.Name = "txtClientAddress2"
         Me.txtClientAddress2.Left = 5.00!
-        Me.txtClientAddress2.Top = 3.08!
+        Me.txtClientAddress2.Top = 3.30!
         Me.txtClientAddress2.Width = 2.40!
         Me.txtClientAddress2.Height = 0.2!
         Me.txtClientZipCode.Name = "txtClientZipCode"
         Me.txtClientZipCode.Left = 0.00!
-        Me.txtClientZipCode.Top = 3.30!
+        Me.txtClientZipCode.Top = 3.52!
         Me.txtClientZipCode.Width = 2.40!
         Me.txtClientZipCode.Height = 0.2!
         Me.txtAddressOther.Name = "txtAddressOther"
         Me.txtAddressOther.Left = 2.50!
-        Me.txtAddressOther.Top = 3.30!
+        Me.txtAddressOther.Top = 3.52!
         Me.txtAddressOther.Width = 2.40!
         Me.txtAddressOther.Height = 0.2!
         Me.txtClientCountry.Name = "txtClientCountry"
         Me.txtClientCountry.Left = 5.00!
-        Me.txtClientCountry.Top = 3.30!
+        Me.txtClientCountry.Top = 3.52!
         Me.txtClientCountry.Width = 2.40!
         Me.txtClientCountry.Height = 0.2!
         Me.txtPaymentDate.Name = "txtPaymentDate"
         Me.txtPaymentDate.Left = 0.00!
-        Me.txtPaymentDate.Top = 3.52!
+        Me.txtPaymentDate.Top = 3.74!
         Me.txtPaymentDate.Width = 2.40!
         Me.txtPaymentDate.Height = 0.2!
         Me.txtReceiptDate.Name = "txtReceiptDate"
         Me.txtReceiptDate.Left = 2.50!
-        Me.txtReceiptDate.Top = 3.52!
+        Me.txtReceiptDate.Top = 3.74!
         Me.txtReceiptDate.Width = 2.40!
         Me.txtReceiptDate.Height = 0.2!
         Me.lblPaymentDate.Name = "lblPaymentDate"
         Me.lblPaymentDate.Left = 5.00!
-        Me.lblPaymentDate.Top = 3.52!
+        Me.lblPaymentDate.Top = 3.74!
         Me.lblPaymentDate.Width = 2.40!
         Me.lblPaymentDate.Height = 0.2!
         Me.lblReceiptDate.Name = "lblReceiptDate"
         Me.lblReceiptDate.Left = 0.00!
-        Me.lblReceiptDate.Top = 3.74!
+        Me.lblReceiptDate.Top = 3.96!
         Me.lblReceiptDate.Width = 2.40!
         Me.lblReceiptDate.Height = 0.2!
         '

@@ -33,7 +33,7 @@ Partial Public Class arReceiptTaxA407
                     Me.lblDiscount.Text = StringTable2.GetString(295484) & ._discountPercentTextBox.Text & StringTable2.GetString(10647)
                     Me.txtAdvance.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
                     Me.txtDeposit.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
-                    If .cboReceiptType.SelectedIndex = ResourceReader.ReadInt32(267112) Then
+                    If .cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(267112) Then
                         ' Reads back the discount, advance and deposit fields just formatted
                         ' above, so those assignments must run first. The deposit is subtracted
                         ' only for this receipt type.
@@ -84,11 +84,11 @@ Partial Public Class arReceiptTaxA407
             End With
         End If
         ' This runs whether or not there is an invoice id.
-        Select Case frmInvoiceDetail.cboReceiptType.SelectedIndex
+        Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex
             Case ResourceReader.ReadInt32(267144)
-                Me.lblReceiptNo.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
+                Me.lblReceiptNo.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
             Case Else
-                Me.lblReceiptNo.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
+                Me.lblReceiptNo.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End Select
         Me.txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)
     End Sub

@@ -23,7 +23,7 @@ Partial Public Class arReceiptTaxA407
         ' its designer text.
         Dim bFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkTaxReceipt), 1, 0) = ConstantTable.ReadInt32(267148)
         If bFlag Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ConstantTable.ReadInt32(267152)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(267152)
                 Case 0
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61895))
                 Case 1
@@ -45,26 +45,26 @@ Partial Public Class arReceiptTaxA407
         Else
             ' In this branch most cases print the user-typed txtDocTitle. Only 0, 1 and 6 use
             ' fixed table strings, the same ones the tax branch uses for those numbers.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ConstantTable.ReadInt32(267156)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(267156)
                 Case 0
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61895))
                 Case 1
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61924))
                 Case 2
                 Case 3
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 4
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 5
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 6
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(325741))
                 Case 7
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 8
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 9
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
             End Select
         End If
 #End Region
@@ -76,9 +76,9 @@ Partial Public Class arReceiptTaxA407
         ' And does not short-circuit here, so the PO-number comparison runs even when the
         ' _defaultFlags test fails. The reference number is only tried when this test fails,
         ' and if neither holds txtReference keeps its designer text.
-        bFlag = _defaultFlags = ConstantTable.ReadInt32(267172) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNumber)), "", ConstantTable.ReadInt32(267176) <> 0) = ConstantTable.ReadInt32(267180), 1, 0) = ConstantTable.ReadInt32(267184)
+        bFlag = _defaultFlags = ConstantTable.ReadInt32(267172) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber)), "", ConstantTable.ReadInt32(267176) <> 0) = ConstantTable.ReadInt32(267180), 1, 0) = ConstantTable.ReadInt32(267184)
         If bFlag Then
-            TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtOrderNumber))
+            TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber))
         Else
             bFlag = If(_defaultFlags = ConstantTable.ReadInt32(267188), 1, 0) = ConstantTable.ReadInt32(267192) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox)), "", ConstantTable.ReadInt32(267196) <> 0) = ConstantTable.ReadInt32(267200), 1, 0) = ConstantTable.ReadInt32(267204)
             If bFlag Then TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox))

@@ -65,6 +65,7 @@ Partial Public Class arReceiptTaxA407
     Private WithEvents ReportLabel32 As DataDynamics.ActiveReports.Label
     Private WithEvents ReportLabel33 As DataDynamics.ActiveReports.Label
     Private WithEvents ReportLabel34 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblDocTitle As DataDynamics.ActiveReports.Label
     Friend WithEvents TextField01 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TextField02 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TextField03 As DataDynamics.ActiveReports.TextBox
@@ -112,9 +113,7 @@ Partial Public Class arReceiptTaxA407
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents lblCompanyName As DataDynamics.ActiveReports.Label
     Friend WithEvents lblReceiptNo As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtReceiptNo As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblNote As DataDynamics.ActiveReports.Label
-    Friend WithEvents txtOrderNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReference As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAddress As DataDynamics.ActiveReports.TextBox
@@ -177,8 +176,8 @@ Partial Public Class arReceiptTaxA407
         Me._addressTextBox = New DataDynamics.ActiveReports.TextBox()
         Me._customerNameTextBox = New DataDynamics.ActiveReports.TextBox()
         Me._customerTaxIdTextBox = New DataDynamics.ActiveReports.TextBox()
+        Me.lblDocTitle = New DataDynamics.ActiveReports.Label()
         Me.lblNote = New DataDynamics.ActiveReports.Label()
-        Me.txtOrderNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtReference = New DataDynamics.ActiveReports.TextBox()
         Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
         Me.txtAddress = New DataDynamics.ActiveReports.TextBox()
@@ -220,11 +219,10 @@ Partial Public Class arReceiptTaxA407
         Me.lblDiscount = New DataDynamics.ActiveReports.Label()
         Me.lblCompanyName = New DataDynamics.ActiveReports.Label()
         Me.lblReceiptNo = New DataDynamics.ActiveReports.Label()
-        Me.txtReceiptNo = New DataDynamics.ActiveReports.TextBox()
         '
         'ReportPageHeader
         '
-        Me.ReportPageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.NetDiscountTextBox, Me.ReferenceDocTextBox, Me.ConditionTextBox, Me.InvoiceIdTextBox, Me.TextField01, Me.TextField02, Me.TextField03, Me.TextField04, Me.TextField05, Me.TextField06, Me.TextField07, Me.TextField08, Me.TextField09, Me.TextField10, Me.TextField11, Me.TextField12, Me.TextField13, Me.TextField14, Me.TextField15, Me.TextField16, Me.TextField17, Me.TextField18, Me.TextField19, Me.TextField20, Me.TextField21, Me.TextField22, Me.TextField23, Me.TextField24, Me.TextField25, Me.TextField26, Me.PrintByTextBox, Me._remarkTextBox, Me.picLogo, Me._addressTextBox, Me._customerNameTextBox, Me._customerTaxIdTextBox, Me.lblNote, Me.txtOrderNumber, Me.txtReference, Me.txtCompanyName, Me.txtAddress, Me.txtCompanyLine2, Me.txtTaxId, Me.txtCustomerName, Me.txtCustomerNameCopy, Me.txtNote, Me.txtCustomerBranch, Me.txtAddress1, Me.txtAddress2, Me.txtAddress3, Me.txtAddress4, Me.txtCustomerTaxId, Me.txtCustomerPhone, Me.txtDocDate, Me.txtDueDate, Me.txtRemark, Me.lblDocDate, Me.lblDueDate})
+        Me.ReportPageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.NetDiscountTextBox, Me.ReferenceDocTextBox, Me.ConditionTextBox, Me.InvoiceIdTextBox, Me.TextField01, Me.TextField02, Me.TextField03, Me.TextField04, Me.TextField05, Me.TextField06, Me.TextField07, Me.TextField08, Me.TextField09, Me.TextField10, Me.TextField11, Me.TextField12, Me.TextField13, Me.TextField14, Me.TextField15, Me.TextField16, Me.TextField17, Me.TextField18, Me.TextField19, Me.TextField20, Me.TextField21, Me.TextField22, Me.TextField23, Me.TextField24, Me.TextField25, Me.TextField26, Me.PrintByTextBox, Me._remarkTextBox, Me.picLogo, Me._addressTextBox, Me._customerNameTextBox, Me._customerTaxIdTextBox, Me.lblDocTitle, Me.lblNote, Me.txtReference, Me.txtCompanyName, Me.txtAddress, Me.txtCompanyLine2, Me.txtTaxId, Me.txtCustomerName, Me.txtCustomerNameCopy, Me.txtNote, Me.txtCustomerBranch, Me.txtAddress1, Me.txtAddress2, Me.txtAddress3, Me.txtAddress4, Me.txtCustomerTaxId, Me.txtCustomerPhone, Me.txtDocDate, Me.txtDueDate, Me.txtRemark, Me.lblDocDate, Me.lblDueDate})
         Me.ReportPageHeader.Height = 4.40!
         Me.ReportPageHeader.Name = "ReportPageHeader"
         Me.NetDiscountTextBox.Name = "NetDiscountTextBox"
@@ -407,16 +405,16 @@ Partial Public Class arReceiptTaxA407
         Me._customerTaxIdTextBox.Top = 2.42!
         Me._customerTaxIdTextBox.Width = 2.40!
         Me._customerTaxIdTextBox.Height = 0.2!
+        Me.lblDocTitle.Name = "lblDocTitle"
+        Me.lblDocTitle.Left = 0.00!
+        Me.lblDocTitle.Top = 2.64!
+        Me.lblDocTitle.Width = 2.40!
+        Me.lblDocTitle.Height = 0.2!
         Me.lblNote.Name = "lblNote"
-        Me.lblNote.Left = 0.00!
+        Me.lblNote.Left = 2.50!
         Me.lblNote.Top = 2.64!
         Me.lblNote.Width = 2.40!
         Me.lblNote.Height = 0.2!
-        Me.txtOrderNumber.Name = "txtOrderNumber"
-        Me.txtOrderNumber.Left = 2.50!
-        Me.txtOrderNumber.Top = 2.64!
-        Me.txtOrderNumber.Width = 2.40!
-        Me.txtOrderNumber.Height = 0.2!
         Me.txtReference.Name = "txtReference"
         Me.txtReference.Left = 5.00!
         Me.txtReference.Top = 2.64!
@@ -561,7 +559,7 @@ Partial Public Class arReceiptTaxA407
         '
         'ReportPageFooter
         '
-        Me.ReportPageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me._discountTextBox, Me._grandTotalTextBox, Me.txtInvoiceId, Me.txtTotalAmount, Me.txtBalance, Me.txtAdvance, Me.txtDeposit, Me.txtAmountPaid, Me.txtAmountInWords, Me.txtFooterNote, Me.txtRemarks, Me.lblDiscount, Me.lblCompanyName, Me.lblReceiptNo, Me.txtReceiptNo})
+        Me.ReportPageFooter.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me._discountTextBox, Me._grandTotalTextBox, Me.txtInvoiceId, Me.txtTotalAmount, Me.txtBalance, Me.txtAdvance, Me.txtDeposit, Me.txtAmountPaid, Me.txtAmountInWords, Me.txtFooterNote, Me.txtRemarks, Me.lblDiscount, Me.lblCompanyName, Me.lblReceiptNo})
         Me.ReportPageFooter.Height = 1.10!
         Me.ReportPageFooter.Name = "ReportPageFooter"
         Me._discountTextBox.Name = "_discountTextBox"
@@ -634,11 +632,6 @@ Partial Public Class arReceiptTaxA407
         Me.lblReceiptNo.Top = 0.88!
         Me.lblReceiptNo.Width = 2.40!
         Me.lblReceiptNo.Height = 0.2!
-        Me.txtReceiptNo.Name = "txtReceiptNo"
-        Me.txtReceiptNo.Left = 5.00!
-        Me.txtReceiptNo.Top = 0.88!
-        Me.txtReceiptNo.Width = 2.40!
-        Me.txtReceiptNo.Height = 0.2!
         Me.Sections.Add(Me.ReportPageHeader)
         Me.Sections.Add(Me.ReportDetail)
         Me.Sections.Add(Me.ReportPageFooter)

@@ -22,7 +22,7 @@ Partial Public Class arReceiptTaxA408
 		Me.txtLineNo.Text = CStr(_pageNumber) & StringTable2.GetString(3425)
 
 		With frmInvoiceDetail
-			If .chkShowItemCode.Checked Then
+			If ._showIdCheckBox.Checked Then
 				Me.txtDescription.Text = Trim(CStr(._dataGridView.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270156)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270160)).Value))
 			Else
 				Me.txtDescription.Text = Trim(CStr(._dataGridView.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270164)).Value))

@@ -49,7 +49,7 @@ Partial Public Class arReceiptTaxA408
 
                 ' Discount, deposit and VAT must already be set above, because the net amount
                 ' reads them back from this report's boxes, not from the invoice screen.
-                blnCheck = Support.ReceiptHolder.Invoke(varInvoiceDetail.cboReceiptType) = Support.ResourceReader.ReadInt32(270240)
+                blnCheck = Support.ReceiptHolder.Invoke(varInvoiceDetail.cmbInvoiceType) = Support.ResourceReader.ReadInt32(270240)
                 If blnCheck Then
                     ' For this document type VAT is also subtracted, e.g. amount 1000,
                     ' discount 50, deposit 100, VAT 70 gives 780; the other branch gives 850.
@@ -123,7 +123,7 @@ Partial Public Class arReceiptTaxA408
 
         ' ActiveDocument.InvoiceDetail is read even after the fields were cleared, so it must
         ' be non-null in both cases or this line throws.
-        I = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
+        I = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
         blnCheck2 = I = Support.ResourceReader.ReadInt32(270276)
         If blnCheck2 Then
             ' Only the title prefix depends on the document type; the document number is the

@@ -76,13 +76,13 @@ Partial Public Class arReceiptTaxA408
                 Case 0
                     ' The symbol comes from the form's CurrencyCode, so it follows the document
                     ' rather than a fixed string.
-                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
+                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.CurrencyComboBox)))
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270384), ConstantTable.ReadInt32(270388)))
                     TextSetter.Invoke(txtTotalNet, "")
                     ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270392)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270396))
                 Case 1
-                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
+                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.CurrencyComboBox)))
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270400), ConstantTable.ReadInt32(270404)))
                     TextSetter.Invoke(txtTotalNet, "")
                     ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270408)))
@@ -93,19 +93,19 @@ Partial Public Class arReceiptTaxA408
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270416), ConstantTable.ReadInt32(270420)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270424))
                 Case 3
-                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
+                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.CurrencyComboBox)))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270428), ConstantTable.ReadInt32(270432)))
                     ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270436)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270440))
                 Case 4
-                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
+                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.CurrencyComboBox)))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270444), ConstantTable.ReadInt32(270448)))
                     ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270452)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270456))
                 Case 5
-                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
+                    TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.CurrencyComboBox)))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270460), ConstantTable.ReadInt32(270464)))
                     ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270468)))

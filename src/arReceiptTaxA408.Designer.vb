@@ -67,6 +67,8 @@ Partial Public Class arReceiptTaxA408
 	Private WithEvents TextBox27 As DataDynamics.ActiveReports.TextBox
 	Private WithEvents Line01 As DataDynamics.ActiveReports.Line
 	Private WithEvents Label32 As DataDynamics.ActiveReports.Label
+	Friend WithEvents txtTotalNetSymbol As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTotalNet As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents TextBox1 As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents TextBox2 As DataDynamics.ActiveReports.TextBox
 	Friend WithEvents TextBox3 As DataDynamics.ActiveReports.TextBox
@@ -153,6 +155,8 @@ Partial Public Class arReceiptTaxA408
 		Me.txtTaxID = New DataDynamics.ActiveReports.TextBox()
 		Me.lblDate = New DataDynamics.ActiveReports.Label()
 		Me.txtDate = New DataDynamics.ActiveReports.TextBox()
+		Me.txtTotalNetSymbol = New DataDynamics.ActiveReports.TextBox()
+		Me.txtTotalNet = New DataDynamics.ActiveReports.TextBox()
 		Me.txtHeaderRecTax = New DataDynamics.ActiveReports.TextBox()
 		Me.txtHeaderFPA = New DataDynamics.ActiveReports.TextBox()
 		Me.txtCompanyInfo = New DataDynamics.ActiveReports.TextBox()
@@ -193,8 +197,8 @@ Partial Public Class arReceiptTaxA408
 		'
 		'PageHeaderSection
 		'
-		Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TaxIdTextBox, Me.TotalTextBox, Me.TaxTextBox, Me.CustomerLabel, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.txtAddress, Me.PicLogo, Me.TxtCompanyName, Me.txtTaxID, Me.lblDate, Me.txtDate, Me.txtHeaderRecTax, Me.txtHeaderFPA, Me.txtCompanyInfo, Me.txtCompanyTaxId, Me.txtName, Me.lblName, Me.txtCode, Me.txtTitle, Me.txtCity, Me.txtArea, Me.txtCustomerAddress, Me.txtProfession, Me.txtTaxOffice, Me.txtTime, Me.txtNumber, Me.lblTime})
-		Me.PageHeaderSection.Height = 3.96!
+		Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TaxIdTextBox, Me.TotalTextBox, Me.TaxTextBox, Me.CustomerLabel, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.txtAddress, Me.PicLogo, Me.TxtCompanyName, Me.txtTaxID, Me.lblDate, Me.txtDate, Me.txtTotalNetSymbol, Me.txtTotalNet, Me.txtHeaderRecTax, Me.txtHeaderFPA, Me.txtCompanyInfo, Me.txtCompanyTaxId, Me.txtName, Me.lblName, Me.txtCode, Me.txtTitle, Me.txtCity, Me.txtArea, Me.txtCustomerAddress, Me.txtProfession, Me.txtTaxOffice, Me.txtTime, Me.txtNumber, Me.lblTime})
+		Me.PageHeaderSection.Height = 4.18!
 		Me.PageHeaderSection.Name = "PageHeaderSection"
 		Me.TaxIdTextBox.Name = "TaxIdTextBox"
 		Me.TaxIdTextBox.Left = 0.00!
@@ -381,84 +385,94 @@ Partial Public Class arReceiptTaxA408
 		Me.txtDate.Top = 2.64!
 		Me.txtDate.Width = 2.40!
 		Me.txtDate.Height = 0.2!
+		Me.txtTotalNetSymbol.Name = "txtTotalNetSymbol"
+		Me.txtTotalNetSymbol.Left = 2.50!
+		Me.txtTotalNetSymbol.Top = 2.64!
+		Me.txtTotalNetSymbol.Width = 2.40!
+		Me.txtTotalNetSymbol.Height = 0.2!
+		Me.txtTotalNet.Name = "txtTotalNet"
+		Me.txtTotalNet.Left = 5.00!
+		Me.txtTotalNet.Top = 2.64!
+		Me.txtTotalNet.Width = 2.40!
+		Me.txtTotalNet.Height = 0.2!
 		Me.txtHeaderRecTax.Name = "txtHeaderRecTax"
-		Me.txtHeaderRecTax.Left = 2.50!
-		Me.txtHeaderRecTax.Top = 2.64!
+		Me.txtHeaderRecTax.Left = 0.00!
+		Me.txtHeaderRecTax.Top = 2.86!
 		Me.txtHeaderRecTax.Width = 2.40!
 		Me.txtHeaderRecTax.Height = 0.2!
 		Me.txtHeaderFPA.Name = "txtHeaderFPA"
-		Me.txtHeaderFPA.Left = 5.00!
-		Me.txtHeaderFPA.Top = 2.64!
+		Me.txtHeaderFPA.Left = 2.50!
+		Me.txtHeaderFPA.Top = 2.86!
 		Me.txtHeaderFPA.Width = 2.40!
 		Me.txtHeaderFPA.Height = 0.2!
 		Me.txtCompanyInfo.Name = "txtCompanyInfo"
-		Me.txtCompanyInfo.Left = 0.00!
+		Me.txtCompanyInfo.Left = 5.00!
 		Me.txtCompanyInfo.Top = 2.86!
 		Me.txtCompanyInfo.Width = 2.40!
 		Me.txtCompanyInfo.Height = 0.2!
 		Me.txtCompanyTaxId.Name = "txtCompanyTaxId"
-		Me.txtCompanyTaxId.Left = 2.50!
-		Me.txtCompanyTaxId.Top = 2.86!
+		Me.txtCompanyTaxId.Left = 0.00!
+		Me.txtCompanyTaxId.Top = 3.08!
 		Me.txtCompanyTaxId.Width = 2.40!
 		Me.txtCompanyTaxId.Height = 0.2!
 		Me.txtName.Name = "txtName"
-		Me.txtName.Left = 5.00!
-		Me.txtName.Top = 2.86!
+		Me.txtName.Left = 2.50!
+		Me.txtName.Top = 3.08!
 		Me.txtName.Width = 2.40!
 		Me.txtName.Height = 0.2!
 		Me.lblName.Name = "lblName"
-		Me.lblName.Left = 0.00!
+		Me.lblName.Left = 5.00!
 		Me.lblName.Top = 3.08!
 		Me.lblName.Width = 2.40!
 		Me.lblName.Height = 0.2!
 		Me.txtCode.Name = "txtCode"
-		Me.txtCode.Left = 2.50!
-		Me.txtCode.Top = 3.08!
+		Me.txtCode.Left = 0.00!
+		Me.txtCode.Top = 3.30!
 		Me.txtCode.Width = 2.40!
 		Me.txtCode.Height = 0.2!
 		Me.txtTitle.Name = "txtTitle"
-		Me.txtTitle.Left = 5.00!
-		Me.txtTitle.Top = 3.08!
+		Me.txtTitle.Left = 2.50!
+		Me.txtTitle.Top = 3.30!
 		Me.txtTitle.Width = 2.40!
 		Me.txtTitle.Height = 0.2!
 		Me.txtCity.Name = "txtCity"
-		Me.txtCity.Left = 0.00!
+		Me.txtCity.Left = 5.00!
 		Me.txtCity.Top = 3.30!
 		Me.txtCity.Width = 2.40!
 		Me.txtCity.Height = 0.2!
 		Me.txtArea.Name = "txtArea"
-		Me.txtArea.Left = 2.50!
-		Me.txtArea.Top = 3.30!
+		Me.txtArea.Left = 0.00!
+		Me.txtArea.Top = 3.52!
 		Me.txtArea.Width = 2.40!
 		Me.txtArea.Height = 0.2!
 		Me.txtCustomerAddress.Name = "txtCustomerAddress"
-		Me.txtCustomerAddress.Left = 5.00!
-		Me.txtCustomerAddress.Top = 3.30!
+		Me.txtCustomerAddress.Left = 2.50!
+		Me.txtCustomerAddress.Top = 3.52!
 		Me.txtCustomerAddress.Width = 2.40!
 		Me.txtCustomerAddress.Height = 0.2!
 		Me.txtProfession.Name = "txtProfession"
-		Me.txtProfession.Left = 0.00!
+		Me.txtProfession.Left = 5.00!
 		Me.txtProfession.Top = 3.52!
 		Me.txtProfession.Width = 2.40!
 		Me.txtProfession.Height = 0.2!
 		Me.txtTaxOffice.Name = "txtTaxOffice"
-		Me.txtTaxOffice.Left = 2.50!
-		Me.txtTaxOffice.Top = 3.52!
+		Me.txtTaxOffice.Left = 0.00!
+		Me.txtTaxOffice.Top = 3.74!
 		Me.txtTaxOffice.Width = 2.40!
 		Me.txtTaxOffice.Height = 0.2!
 		Me.txtTime.Name = "txtTime"
-		Me.txtTime.Left = 5.00!
-		Me.txtTime.Top = 3.52!
+		Me.txtTime.Left = 2.50!
+		Me.txtTime.Top = 3.74!
 		Me.txtTime.Width = 2.40!
 		Me.txtTime.Height = 0.2!
 		Me.txtNumber.Name = "txtNumber"
-		Me.txtNumber.Left = 0.00!
+		Me.txtNumber.Left = 5.00!
 		Me.txtNumber.Top = 3.74!
 		Me.txtNumber.Width = 2.40!
 		Me.txtNumber.Height = 0.2!
 		Me.lblTime.Name = "lblTime"
-		Me.lblTime.Left = 2.50!
-		Me.lblTime.Top = 3.74!
+		Me.lblTime.Left = 0.00!
+		Me.lblTime.Top = 3.96!
 		Me.lblTime.Width = 2.40!
 		Me.lblTime.Height = 0.2!
 		'

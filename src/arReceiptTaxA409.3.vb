@@ -66,7 +66,7 @@ Partial Public Class arReceiptTaxA409
     Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs) Handles DetailSection.Format
         txtLineNo.Text = CStr(RecordIndex) & StringTable2.GetString(3425)
         With frmInvoiceDetail
-            If .chkShowItemCode.Checked Then
+            If ._showIdCheckBox.Checked Then
                 txtDescription.Text = Trim(CStr(._dataGridView.Rows(RowCount).Cells(ResourceReader.ReadInt32(273708)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(RowCount).Cells(ResourceReader.ReadInt32(273712)).Value))
             Else
                 txtDescription.Text = Trim(CStr(._dataGridView.Rows(RowCount).Cells(ResourceReader.ReadInt32(273716)).Value))

@@ -21,7 +21,7 @@ Partial Public Class arReceiptTaxA409
             ' lblTitle unchanged, and so does any value with no Case at all. The offset comes
             ' from a different stored number than the one at 38, so the same Case number may
             ' stand for a different document type in each branch.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(273820)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(273820)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
@@ -44,26 +44,26 @@ Partial Public Class arReceiptTaxA409
             ' In this branch most types print the text typed in txtDocumentType rather than a
             ' fixed string. Only 0, 1 and 6 use fixed strings. Case 2 has no body, so it
             ' leaves lblTitle unchanged.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(273824)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(273824)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61924))
                 Case 2
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 5
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 6
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 9
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
             End Select
         End If
 
@@ -288,7 +288,7 @@ Partial Public Class arReceiptTaxA409
         ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(invoiceForm.dtpTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
         ' The delivery date is formatted directly, without the extra conversions used for the
         ' issue time.
-        ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(274348), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpShipDate), CType(ResourceReader.ReadInt32(274348), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtVehicle, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtVehicle)))
 
         ' The barcode always receives the number at 220. This flag only picks which stored

@@ -67,7 +67,7 @@ Partial Public Class arReceiptTaxA410
     Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         Me.txtLineNo.Text = _lineCount & StringTable2.GetString(3425)
         With frmInvoiceDetail
-            If .chkShowItemCode.Checked Then
+            If ._showIdCheckBox.Checked Then
                 Me.txtDescription.Text = UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277216)).Value.ToString)) & StringTable2.GetString(69588) & UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277220)).Value.ToString))
             Else
                 Me.txtDescription.Text = UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277224)).Value.ToString))

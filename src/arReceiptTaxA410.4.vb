@@ -20,7 +20,7 @@ Partial Public Class arReceiptTaxA410
             ' A receipt type whose offset from the base falls outside 0 to 8 matches no case,
             ' and txtDocumentTitle keeps whatever it held. For example, a selector equal to
             ' the base plus 9 sets no title at all.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(277328)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(277328)
                 Case 0
                     TextSetter.Invoke(txtDocumentTitle, StringTable2.GetString(325544))
                 Case 1
@@ -43,7 +43,7 @@ Partial Public Class arReceiptTaxA410
         Else
             ' This base is read separately from the one in the credit-note branch, so the same
             ' receipt type can land on different cases depending on the flag.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(277332)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(277332)
                 Case 0
                     TextSetter.Invoke(txtDocumentTitle, StringTable2.GetString(325544))
                 Case 1
@@ -51,17 +51,17 @@ Partial Public Class arReceiptTaxA410
                 Case 2
                     TextSetter.Invoke(txtDocumentTitle, StringTable2.GetString(325644))
                 Case 3
-                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 4
-                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 5
                     TextSetter.Invoke(txtDocumentTitle, StringTable2.GetString(325741))
                 Case 6
-                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 7
-                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
                 Case 8
-                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtDocumentTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
             End Select
         End If
 
