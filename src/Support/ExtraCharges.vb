@@ -17,12 +17,5 @@ Friend NotInheritable Class ExtraCharges
     Friend Shared Sub Apply(ByVal control As Control, ByVal value As Boolean)
         Invoke(control, value)
     End Sub
-
-    ''' <summary>
-    ''' Enables or disables the toolbar button.
-    ''' </summary>
-    Friend Shared Sub Invoke(ByVal item As DevComponents.DotNetBar.BaseItem, ByVal value As Boolean)
-        item.Enabled = value
-    End Sub
 End Class
 End Namespace

@@ -231,7 +231,6 @@ Namespace Global.Support
             Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
             ''' <summary>The footer note, slogan and validity date that the printed quotations show.</summary>
             Public FooterNote As String
-            Public ShowFooterNote As Boolean
             Public Slogan As String
             Public ShowSlogan As Boolean
             Public ShowValidityDate As Boolean
