@@ -52,9 +52,9 @@ Partial Public Class arReceiptTaxA4
             frmtmp = ReportContext.ActiveDocument.InvoiceDetail
             ' With prices hidden, all three price boxes get the form's BlankText instead of
             ' keeping whatever they held before.
-            ProtectedSelfHolder040.Invoke(Me.TextBox43, Holder045.Invoke(frmtmp.BlankText))
-            ProtectedSelfHolder040.Invoke(Me.TextBox44, Holder045.Invoke(frmtmp.BlankText))
-            ProtectedSelfHolder040.Invoke(Me.TextBox45, Holder045.Invoke(frmtmp.BlankText))
+            ProtectedSelfHolder040.Invoke(Me.TextBox43, Holder045.Invoke(frmtmp.txtEmptyValue))
+            ProtectedSelfHolder040.Invoke(Me.TextBox44, Holder045.Invoke(frmtmp.txtEmptyValue))
+            ProtectedSelfHolder040.Invoke(Me.TextBox45, Holder045.Invoke(frmtmp.txtEmptyValue))
             frmtmp = InvoiceDetailFormHolder.Form
         End If
         ' Advances the grid row only after every cell for this line has been read. Moving it

@@ -194,10 +194,54 @@ Partial Class frmInvoiceDetail
     Friend WithEvents txtWithholdingAmount As System.Windows.Forms.TextBox
     Friend WithEvents UseLocalLayout As System.Windows.Forms.CheckBox
     Friend WithEvents chkShowPrices As System.Windows.Forms.CheckBox
-    Friend WithEvents BlankText As System.Windows.Forms.TextBox
     Friend WithEvents txtAdvancePaid As System.Windows.Forms.TextBox
     Friend WithEvents dtpChequeDate As System.Windows.Forms.DateTimePicker
     Friend WithEvents txtChequeNumber As System.Windows.Forms.TextBox
+    Friend WithEvents IsLayerMode As System.Windows.Forms.CheckBox
+    Friend WithEvents ShowDiscount As System.Windows.Forms.CheckBox
+    Friend WithEvents cboBalanceMode As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCopyMode As System.Windows.Forms.ComboBox
+    Friend WithEvents cboLineItemType As System.Windows.Forms.ComboBox
+    Friend WithEvents chkAppendNote As System.Windows.Forms.CheckBox
+    Friend WithEvents chkArabic As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCheque As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCombineDescription As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPrintDeliveryName As System.Windows.Forms.CheckBox
+    Friend WithEvents chkReference As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShortLabels As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowBalance As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowBatch As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowChequeDate As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowClientCopy As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowEmail As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowEmployee As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowPaymentTerms As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowReceiptNumber As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowSignature As System.Windows.Forms.CheckBox
+    Friend WithEvents chkShowTax As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSmallFormat As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTaxInvoice As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUseListedAmount As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Servicio As System.Windows.Forms.CheckBox
+    Friend WithEvents lblDocumentTitle As System.Windows.Forms.Label
+    Friend WithEvents pnlNarration As System.Windows.Forms.Panel
+    Friend WithEvents rbTaxPercent As System.Windows.Forms.RadioButton
+    Friend WithEvents rbVatValue As System.Windows.Forms.RadioButton
+    Friend WithEvents txtAdjustment As System.Windows.Forms.TextBox
+    Friend WithEvents txtCredit As System.Windows.Forms.TextBox
+    Friend WithEvents txtCurrency As System.Windows.Forms.TextBox
+    Friend WithEvents txtDesignation As System.Windows.Forms.TextBox
+    Friend WithEvents txtInsurance As System.Windows.Forms.TextBox
+    Friend WithEvents txtLineAmountUnitOfMeasurement As System.Windows.Forms.TextBox
+    Friend WithEvents txtQuotationNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtREP_EMAIL As System.Windows.Forms.TextBox
+    Friend WithEvents txtRegistration As System.Windows.Forms.TextBox
+    Friend WithEvents txtRetentionAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtReturns As System.Windows.Forms.TextBox
+    Friend WithEvents txtSVC_DETAIL_DESC_ARD As System.Windows.Forms.TextBox
+    Friend WithEvents txtSecondTax As System.Windows.Forms.TextBox
+    Friend WithEvents txtServiceCode As System.Windows.Forms.TextBox
+    Friend WithEvents txtTariffNumber As System.Windows.Forms.TextBox
     Friend WithEvents col_Qty As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_UnitPrice As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_GrossValue As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -206,6 +250,14 @@ Partial Class frmInvoiceDetail
 
     ''' <summary>Whether a receipt's lines run out of the page; the receipts read it.</summary>
     Friend blnOutofPage As Boolean
+    ''' <summary>The receipt settings that the receipts read from the window; each starts at its default.</summary>
+    Friend IncludeReference As Boolean
+    Friend InvoiceType As Integer
+    Friend IsSaved As Boolean
+    Friend PaymentMode As Integer
+    Friend PreviousBalance As Double
+    Friend PrintMode As Integer
+    Friend ShowPreviousBalance As Boolean
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
@@ -528,10 +580,54 @@ Partial Class frmInvoiceDetail
         Me.txtWithholdingAmount = New System.Windows.Forms.TextBox()
         Me.UseLocalLayout = New System.Windows.Forms.CheckBox()
         Me.chkShowPrices = New System.Windows.Forms.CheckBox()
-        Me.BlankText = New System.Windows.Forms.TextBox()
         Me.txtAdvancePaid = New System.Windows.Forms.TextBox()
         Me.dtpChequeDate = New System.Windows.Forms.DateTimePicker()
         Me.txtChequeNumber = New System.Windows.Forms.TextBox()
+        Me.IsLayerMode = New System.Windows.Forms.CheckBox()
+        Me.ShowDiscount = New System.Windows.Forms.CheckBox()
+        Me.cboBalanceMode = New System.Windows.Forms.ComboBox()
+        Me.cboCopyMode = New System.Windows.Forms.ComboBox()
+        Me.cboLineItemType = New System.Windows.Forms.ComboBox()
+        Me.chkAppendNote = New System.Windows.Forms.CheckBox()
+        Me.chkArabic = New System.Windows.Forms.CheckBox()
+        Me.chkCheque = New System.Windows.Forms.CheckBox()
+        Me.chkCombineDescription = New System.Windows.Forms.CheckBox()
+        Me.chkPrintDeliveryName = New System.Windows.Forms.CheckBox()
+        Me.chkReference = New System.Windows.Forms.CheckBox()
+        Me.chkShortLabels = New System.Windows.Forms.CheckBox()
+        Me.chkShowBalance = New System.Windows.Forms.CheckBox()
+        Me.chkShowBatch = New System.Windows.Forms.CheckBox()
+        Me.chkShowChequeDate = New System.Windows.Forms.CheckBox()
+        Me.chkShowClientCopy = New System.Windows.Forms.CheckBox()
+        Me.chkShowEmail = New System.Windows.Forms.CheckBox()
+        Me.chkShowEmployee = New System.Windows.Forms.CheckBox()
+        Me.chkShowPaymentTerms = New System.Windows.Forms.CheckBox()
+        Me.chkShowReceiptNumber = New System.Windows.Forms.CheckBox()
+        Me.chkShowSignature = New System.Windows.Forms.CheckBox()
+        Me.chkShowTax = New System.Windows.Forms.CheckBox()
+        Me.chkSmallFormat = New System.Windows.Forms.CheckBox()
+        Me.chkTaxInvoice = New System.Windows.Forms.CheckBox()
+        Me.chkUseListedAmount = New System.Windows.Forms.CheckBox()
+        Me.chk_Servicio = New System.Windows.Forms.CheckBox()
+        Me.lblDocumentTitle = New System.Windows.Forms.Label()
+        Me.pnlNarration = New System.Windows.Forms.Panel()
+        Me.rbTaxPercent = New System.Windows.Forms.RadioButton()
+        Me.rbVatValue = New System.Windows.Forms.RadioButton()
+        Me.txtAdjustment = New System.Windows.Forms.TextBox()
+        Me.txtCredit = New System.Windows.Forms.TextBox()
+        Me.txtCurrency = New System.Windows.Forms.TextBox()
+        Me.txtDesignation = New System.Windows.Forms.TextBox()
+        Me.txtInsurance = New System.Windows.Forms.TextBox()
+        Me.txtLineAmountUnitOfMeasurement = New System.Windows.Forms.TextBox()
+        Me.txtQuotationNo = New System.Windows.Forms.TextBox()
+        Me.txtREP_EMAIL = New System.Windows.Forms.TextBox()
+        Me.txtRegistration = New System.Windows.Forms.TextBox()
+        Me.txtRetentionAmount = New System.Windows.Forms.TextBox()
+        Me.txtReturns = New System.Windows.Forms.TextBox()
+        Me.txtSVC_DETAIL_DESC_ARD = New System.Windows.Forms.TextBox()
+        Me.txtSecondTax = New System.Windows.Forms.TextBox()
+        Me.txtServiceCode = New System.Windows.Forms.TextBox()
+        Me.txtTariffNumber = New System.Windows.Forms.TextBox()
         Me.col_Qty = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.col_UnitPrice = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.col_GrossValue = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -964,10 +1060,54 @@ Partial Class frmInvoiceDetail
         Me.LayoutPanel.Controls.Add(Me.txtWithholdingAmount)
         Me.LayoutPanel.Controls.Add(Me.UseLocalLayout)
         Me.LayoutPanel.Controls.Add(Me.chkShowPrices)
-        Me.LayoutPanel.Controls.Add(Me.BlankText)
         Me.LayoutPanel.Controls.Add(Me.txtAdvancePaid)
         Me.LayoutPanel.Controls.Add(Me.dtpChequeDate)
         Me.LayoutPanel.Controls.Add(Me.txtChequeNumber)
+        Me.LayoutPanel.Controls.Add(Me.IsLayerMode)
+        Me.LayoutPanel.Controls.Add(Me.ShowDiscount)
+        Me.LayoutPanel.Controls.Add(Me.cboBalanceMode)
+        Me.LayoutPanel.Controls.Add(Me.cboCopyMode)
+        Me.LayoutPanel.Controls.Add(Me.cboLineItemType)
+        Me.LayoutPanel.Controls.Add(Me.chkAppendNote)
+        Me.LayoutPanel.Controls.Add(Me.chkArabic)
+        Me.LayoutPanel.Controls.Add(Me.chkCheque)
+        Me.LayoutPanel.Controls.Add(Me.chkCombineDescription)
+        Me.LayoutPanel.Controls.Add(Me.chkPrintDeliveryName)
+        Me.LayoutPanel.Controls.Add(Me.chkReference)
+        Me.LayoutPanel.Controls.Add(Me.chkShortLabels)
+        Me.LayoutPanel.Controls.Add(Me.chkShowBalance)
+        Me.LayoutPanel.Controls.Add(Me.chkShowBatch)
+        Me.LayoutPanel.Controls.Add(Me.chkShowChequeDate)
+        Me.LayoutPanel.Controls.Add(Me.chkShowClientCopy)
+        Me.LayoutPanel.Controls.Add(Me.chkShowEmail)
+        Me.LayoutPanel.Controls.Add(Me.chkShowEmployee)
+        Me.LayoutPanel.Controls.Add(Me.chkShowPaymentTerms)
+        Me.LayoutPanel.Controls.Add(Me.chkShowReceiptNumber)
+        Me.LayoutPanel.Controls.Add(Me.chkShowSignature)
+        Me.LayoutPanel.Controls.Add(Me.chkShowTax)
+        Me.LayoutPanel.Controls.Add(Me.chkSmallFormat)
+        Me.LayoutPanel.Controls.Add(Me.chkTaxInvoice)
+        Me.LayoutPanel.Controls.Add(Me.chkUseListedAmount)
+        Me.LayoutPanel.Controls.Add(Me.chk_Servicio)
+        Me.LayoutPanel.Controls.Add(Me.lblDocumentTitle)
+        Me.LayoutPanel.Controls.Add(Me.pnlNarration)
+        Me.LayoutPanel.Controls.Add(Me.rbTaxPercent)
+        Me.LayoutPanel.Controls.Add(Me.rbVatValue)
+        Me.LayoutPanel.Controls.Add(Me.txtAdjustment)
+        Me.LayoutPanel.Controls.Add(Me.txtCredit)
+        Me.LayoutPanel.Controls.Add(Me.txtCurrency)
+        Me.LayoutPanel.Controls.Add(Me.txtDesignation)
+        Me.LayoutPanel.Controls.Add(Me.txtInsurance)
+        Me.LayoutPanel.Controls.Add(Me.txtLineAmountUnitOfMeasurement)
+        Me.LayoutPanel.Controls.Add(Me.txtQuotationNo)
+        Me.LayoutPanel.Controls.Add(Me.txtREP_EMAIL)
+        Me.LayoutPanel.Controls.Add(Me.txtRegistration)
+        Me.LayoutPanel.Controls.Add(Me.txtRetentionAmount)
+        Me.LayoutPanel.Controls.Add(Me.txtReturns)
+        Me.LayoutPanel.Controls.Add(Me.txtSVC_DETAIL_DESC_ARD)
+        Me.LayoutPanel.Controls.Add(Me.txtSecondTax)
+        Me.LayoutPanel.Controls.Add(Me.txtServiceCode)
+        Me.LayoutPanel.Controls.Add(Me.txtTariffNumber)
         '
         '_closeButton
         '
@@ -2755,25 +2895,298 @@ Partial Class frmInvoiceDetail
         Me.chkShowPrices.Name = "chkShowPrices"
         Me.chkShowPrices.TabIndex = 305
         '
-        'BlankText
-        '
-        Me.BlankText.Name = "BlankText"
-        Me.BlankText.TabIndex = 306
-        '
         'txtAdvancePaid
         '
         Me.txtAdvancePaid.Name = "txtAdvancePaid"
-        Me.txtAdvancePaid.TabIndex = 307
+        Me.txtAdvancePaid.TabIndex = 306
         '
         'dtpChequeDate
         '
         Me.dtpChequeDate.Name = "dtpChequeDate"
-        Me.dtpChequeDate.TabIndex = 308
+        Me.dtpChequeDate.TabIndex = 307
         '
         'txtChequeNumber
         '
         Me.txtChequeNumber.Name = "txtChequeNumber"
-        Me.txtChequeNumber.TabIndex = 309
+        Me.txtChequeNumber.TabIndex = 308
+        '
+        'IsLayerMode
+        '
+        Me.IsLayerMode.AutoSize = True
+        Me.IsLayerMode.Text = "IsLayerMode"
+        Me.IsLayerMode.Name = "IsLayerMode"
+        Me.IsLayerMode.TabIndex = 309
+        '
+        'ShowDiscount
+        '
+        Me.ShowDiscount.AutoSize = True
+        Me.ShowDiscount.Text = "ShowDiscount"
+        Me.ShowDiscount.Name = "ShowDiscount"
+        Me.ShowDiscount.TabIndex = 310
+        '
+        'cboBalanceMode
+        '
+        Me.cboBalanceMode.Name = "cboBalanceMode"
+        Me.cboBalanceMode.TabIndex = 311
+        '
+        'cboCopyMode
+        '
+        Me.cboCopyMode.Name = "cboCopyMode"
+        Me.cboCopyMode.TabIndex = 312
+        '
+        'cboLineItemType
+        '
+        Me.cboLineItemType.Name = "cboLineItemType"
+        Me.cboLineItemType.TabIndex = 313
+        '
+        'chkAppendNote
+        '
+        Me.chkAppendNote.AutoSize = True
+        Me.chkAppendNote.Text = "chkAppendNote"
+        Me.chkAppendNote.Name = "chkAppendNote"
+        Me.chkAppendNote.TabIndex = 314
+        '
+        'chkArabic
+        '
+        Me.chkArabic.AutoSize = True
+        Me.chkArabic.Text = "chkArabic"
+        Me.chkArabic.Name = "chkArabic"
+        Me.chkArabic.TabIndex = 315
+        '
+        'chkCheque
+        '
+        Me.chkCheque.AutoSize = True
+        Me.chkCheque.Text = "chkCheque"
+        Me.chkCheque.Name = "chkCheque"
+        Me.chkCheque.TabIndex = 316
+        '
+        'chkCombineDescription
+        '
+        Me.chkCombineDescription.AutoSize = True
+        Me.chkCombineDescription.Text = "chkCombineDescription"
+        Me.chkCombineDescription.Name = "chkCombineDescription"
+        Me.chkCombineDescription.TabIndex = 317
+        '
+        'chkPrintDeliveryName
+        '
+        Me.chkPrintDeliveryName.AutoSize = True
+        Me.chkPrintDeliveryName.Text = "chkPrintDeliveryName"
+        Me.chkPrintDeliveryName.Name = "chkPrintDeliveryName"
+        Me.chkPrintDeliveryName.TabIndex = 318
+        '
+        'chkReference
+        '
+        Me.chkReference.AutoSize = True
+        Me.chkReference.Text = "chkReference"
+        Me.chkReference.Name = "chkReference"
+        Me.chkReference.TabIndex = 319
+        '
+        'chkShortLabels
+        '
+        Me.chkShortLabels.AutoSize = True
+        Me.chkShortLabels.Text = "chkShortLabels"
+        Me.chkShortLabels.Name = "chkShortLabels"
+        Me.chkShortLabels.TabIndex = 320
+        '
+        'chkShowBalance
+        '
+        Me.chkShowBalance.AutoSize = True
+        Me.chkShowBalance.Text = "chkShowBalance"
+        Me.chkShowBalance.Name = "chkShowBalance"
+        Me.chkShowBalance.TabIndex = 321
+        '
+        'chkShowBatch
+        '
+        Me.chkShowBatch.AutoSize = True
+        Me.chkShowBatch.Text = "chkShowBatch"
+        Me.chkShowBatch.Name = "chkShowBatch"
+        Me.chkShowBatch.TabIndex = 322
+        '
+        'chkShowChequeDate
+        '
+        Me.chkShowChequeDate.AutoSize = True
+        Me.chkShowChequeDate.Text = "chkShowChequeDate"
+        Me.chkShowChequeDate.Name = "chkShowChequeDate"
+        Me.chkShowChequeDate.TabIndex = 323
+        '
+        'chkShowClientCopy
+        '
+        Me.chkShowClientCopy.AutoSize = True
+        Me.chkShowClientCopy.Text = "chkShowClientCopy"
+        Me.chkShowClientCopy.Name = "chkShowClientCopy"
+        Me.chkShowClientCopy.TabIndex = 324
+        '
+        'chkShowEmail
+        '
+        Me.chkShowEmail.AutoSize = True
+        Me.chkShowEmail.Text = "chkShowEmail"
+        Me.chkShowEmail.Name = "chkShowEmail"
+        Me.chkShowEmail.TabIndex = 325
+        '
+        'chkShowEmployee
+        '
+        Me.chkShowEmployee.AutoSize = True
+        Me.chkShowEmployee.Text = "chkShowEmployee"
+        Me.chkShowEmployee.Name = "chkShowEmployee"
+        Me.chkShowEmployee.TabIndex = 326
+        '
+        'chkShowPaymentTerms
+        '
+        Me.chkShowPaymentTerms.AutoSize = True
+        Me.chkShowPaymentTerms.Text = "chkShowPaymentTerms"
+        Me.chkShowPaymentTerms.Name = "chkShowPaymentTerms"
+        Me.chkShowPaymentTerms.TabIndex = 327
+        '
+        'chkShowReceiptNumber
+        '
+        Me.chkShowReceiptNumber.AutoSize = True
+        Me.chkShowReceiptNumber.Text = "chkShowReceiptNumber"
+        Me.chkShowReceiptNumber.Name = "chkShowReceiptNumber"
+        Me.chkShowReceiptNumber.TabIndex = 328
+        '
+        'chkShowSignature
+        '
+        Me.chkShowSignature.AutoSize = True
+        Me.chkShowSignature.Text = "chkShowSignature"
+        Me.chkShowSignature.Name = "chkShowSignature"
+        Me.chkShowSignature.TabIndex = 329
+        '
+        'chkShowTax
+        '
+        Me.chkShowTax.AutoSize = True
+        Me.chkShowTax.Text = "chkShowTax"
+        Me.chkShowTax.Name = "chkShowTax"
+        Me.chkShowTax.TabIndex = 330
+        '
+        'chkSmallFormat
+        '
+        Me.chkSmallFormat.AutoSize = True
+        Me.chkSmallFormat.Text = "chkSmallFormat"
+        Me.chkSmallFormat.Name = "chkSmallFormat"
+        Me.chkSmallFormat.TabIndex = 331
+        '
+        'chkTaxInvoice
+        '
+        Me.chkTaxInvoice.AutoSize = True
+        Me.chkTaxInvoice.Text = "chkTaxInvoice"
+        Me.chkTaxInvoice.Name = "chkTaxInvoice"
+        Me.chkTaxInvoice.TabIndex = 332
+        '
+        'chkUseListedAmount
+        '
+        Me.chkUseListedAmount.AutoSize = True
+        Me.chkUseListedAmount.Text = "chkUseListedAmount"
+        Me.chkUseListedAmount.Name = "chkUseListedAmount"
+        Me.chkUseListedAmount.TabIndex = 333
+        '
+        'chk_Servicio
+        '
+        Me.chk_Servicio.AutoSize = True
+        Me.chk_Servicio.Text = "chk_Servicio"
+        Me.chk_Servicio.Name = "chk_Servicio"
+        Me.chk_Servicio.TabIndex = 334
+        '
+        'lblDocumentTitle
+        '
+        Me.lblDocumentTitle.AutoSize = True
+        Me.lblDocumentTitle.Text = "lblDocumentTitle"
+        Me.lblDocumentTitle.Name = "lblDocumentTitle"
+        Me.lblDocumentTitle.TabIndex = 335
+        '
+        'pnlNarration
+        '
+        Me.pnlNarration.Size = New System.Drawing.Size(110, 20)
+        Me.pnlNarration.Name = "pnlNarration"
+        Me.pnlNarration.TabIndex = 336
+        '
+        'rbTaxPercent
+        '
+        Me.rbTaxPercent.AutoSize = True
+        Me.rbTaxPercent.Text = "rbTaxPercent"
+        Me.rbTaxPercent.Name = "rbTaxPercent"
+        Me.rbTaxPercent.TabIndex = 337
+        '
+        'rbVatValue
+        '
+        Me.rbVatValue.AutoSize = True
+        Me.rbVatValue.Text = "rbVatValue"
+        Me.rbVatValue.Name = "rbVatValue"
+        Me.rbVatValue.TabIndex = 338
+        '
+        'txtAdjustment
+        '
+        Me.txtAdjustment.Name = "txtAdjustment"
+        Me.txtAdjustment.TabIndex = 339
+        '
+        'txtCredit
+        '
+        Me.txtCredit.Name = "txtCredit"
+        Me.txtCredit.TabIndex = 340
+        '
+        'txtCurrency
+        '
+        Me.txtCurrency.Name = "txtCurrency"
+        Me.txtCurrency.TabIndex = 341
+        '
+        'txtDesignation
+        '
+        Me.txtDesignation.Name = "txtDesignation"
+        Me.txtDesignation.TabIndex = 342
+        '
+        'txtInsurance
+        '
+        Me.txtInsurance.Name = "txtInsurance"
+        Me.txtInsurance.TabIndex = 343
+        '
+        'txtLineAmountUnitOfMeasurement
+        '
+        Me.txtLineAmountUnitOfMeasurement.Name = "txtLineAmountUnitOfMeasurement"
+        Me.txtLineAmountUnitOfMeasurement.TabIndex = 344
+        '
+        'txtQuotationNo
+        '
+        Me.txtQuotationNo.Name = "txtQuotationNo"
+        Me.txtQuotationNo.TabIndex = 345
+        '
+        'txtREP_EMAIL
+        '
+        Me.txtREP_EMAIL.Name = "txtREP_EMAIL"
+        Me.txtREP_EMAIL.TabIndex = 346
+        '
+        'txtRegistration
+        '
+        Me.txtRegistration.Name = "txtRegistration"
+        Me.txtRegistration.TabIndex = 347
+        '
+        'txtRetentionAmount
+        '
+        Me.txtRetentionAmount.Name = "txtRetentionAmount"
+        Me.txtRetentionAmount.TabIndex = 348
+        '
+        'txtReturns
+        '
+        Me.txtReturns.Name = "txtReturns"
+        Me.txtReturns.TabIndex = 349
+        '
+        'txtSVC_DETAIL_DESC_ARD
+        '
+        Me.txtSVC_DETAIL_DESC_ARD.Name = "txtSVC_DETAIL_DESC_ARD"
+        Me.txtSVC_DETAIL_DESC_ARD.TabIndex = 350
+        '
+        'txtSecondTax
+        '
+        Me.txtSecondTax.Name = "txtSecondTax"
+        Me.txtSecondTax.TabIndex = 351
+        '
+        'txtServiceCode
+        '
+        Me.txtServiceCode.Name = "txtServiceCode"
+        Me.txtServiceCode.TabIndex = 352
+        '
+        'txtTariffNumber
+        '
+        Me.txtTariffNumber.Name = "txtTariffNumber"
+        Me.txtTariffNumber.TabIndex = 353
         '
         'frmInvoiceDetail
         '
