@@ -4,6 +4,9 @@ Partial Class frmCashToInvoice
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
+    Friend WithEvents chkGroupFooter As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDetailFooter As System.Windows.Forms.CheckBox
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCashToInvoice))
@@ -38,6 +41,9 @@ Partial Class frmCashToInvoice
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.txtSearch = New System.Windows.Forms.TextBox()
+        Me.lblRecordCount = New System.Windows.Forms.Label()
+        Me.chkGroupFooter = New System.Windows.Forms.CheckBox()
+        Me.chkDetailFooter = New System.Windows.Forms.CheckBox()
         Me.MetroToolbar1.SuspendLayout()
         Me.GroupBox5.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
@@ -223,6 +229,29 @@ Partial Class frmCashToInvoice
         Me.GroupBox5.Controls.Add(Me.Label5)
         Me.GroupBox5.Controls.Add(Me.Label6)
         Me.GroupBox5.Controls.Add(Me.txtSearch)
+        Me.GroupBox5.Controls.Add(Me.lblRecordCount)
+        Me.GroupBox5.Controls.Add(Me.chkGroupFooter)
+        Me.GroupBox5.Controls.Add(Me.chkDetailFooter)
+        '
+        'lblRecordCount
+        '
+        Me.lblRecordCount.AutoSize = True
+        Me.lblRecordCount.Location = New System.Drawing.Point(6, 20)
+        Me.lblRecordCount.Name = "lblRecordCount"
+        '
+        'chkGroupFooter
+        '
+        Me.chkGroupFooter.AutoSize = True
+        Me.chkGroupFooter.Location = New System.Drawing.Point(120, 20)
+        Me.chkGroupFooter.Name = "chkGroupFooter"
+        Me.chkGroupFooter.Text = "chkGroupFooter"
+        '
+        'chkDetailFooter
+        '
+        Me.chkDetailFooter.AutoSize = True
+        Me.chkDetailFooter.Location = New System.Drawing.Point(260, 20)
+        Me.chkDetailFooter.Name = "chkDetailFooter"
+        Me.chkDetailFooter.Text = "chkDetailFooter"
         Me.GroupBox5.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
         Me.GroupBox5.ForeColor = System.Drawing.Color.Black
         Me.GroupBox5.Location = New System.Drawing.Point(0, 0)

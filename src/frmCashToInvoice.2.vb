@@ -18,15 +18,15 @@ Partial Class frmCashToInvoice
         Dim column As GridColumn = New GridColumn()
         ' Clearing first lets this method run again without duplicating columns. Any earlier
         ' column objects, with their settings, are dropped.
-        gvItems.Columns.Clear()
-        column = gvItems.Columns.AddField(Support.StringTable2.GetString(27322))
+        SplitsView.Columns.Clear()
+        column = SplitsView.Columns.AddField(Support.StringTable2.GetString(27322))
         column.Caption = Support.StringTable2.GetString(27322)
         column.UnboundType = CType(Support.ResourceReader.ReadInt32(17992), DevExpress.Data.UnboundColumnType)
-        Dim index As Integer = gvItems.Columns.IndexOf(column)
+        Dim index As Integer = SplitsView.Columns.IndexOf(column)
         ' Any nonzero value means visible. Zero hides the column but leaves it in the Columns
         ' collection.
         column.Visible = Support.ResourceReader.ReadInt32(17996) <> 0
-        column = gvItems.Columns.AddField(Support.StringTable2.GetString(27341))
+        column = SplitsView.Columns.AddField(Support.StringTable2.GetString(27341))
         ' Unlike the first column, the caption comes from a different string than the field name,
         ' so renaming the field does not change the header.
         column.Caption = Support.StringTable2.GetString(27360)
@@ -35,29 +35,29 @@ Partial Class frmCashToInvoice
         ' Each block appends a column and sets Visible last. Setting Visible to True puts the
         ' column after those already shown, so the order of these blocks sets the on-screen column
         ' order.
-        column = gvItems.Columns.AddField(Support.StringTable2.GetString(17092))
+        column = SplitsView.Columns.AddField(Support.StringTable2.GetString(17092))
         column.FieldName = Support.StringTable2.GetString(17092)
         column.Caption = Support.StringTable2.GetString(27379)
         column.UnboundType = CType(Support.ResourceReader.ReadInt32(18008), DevExpress.Data.UnboundColumnType)
         column.Visible = Support.ResourceReader.ReadInt32(18012) <> 0
-        column = gvItems.Columns.AddField(Support.StringTable2.GetString(27406))
+        column = SplitsView.Columns.AddField(Support.StringTable2.GetString(27406))
         column.FieldName = Support.StringTable2.GetString(27406)
         column.Caption = Support.StringTable2.GetString(27431)
         column.UnboundType = CType(Support.ResourceReader.ReadInt32(18016), DevExpress.Data.UnboundColumnType)
         column.Visible = Support.ResourceReader.ReadInt32(18020) <> 0
-        column = gvItems.Columns.AddField(Support.StringTable2.GetString(17178))
+        column = SplitsView.Columns.AddField(Support.StringTable2.GetString(17178))
         column.Caption = Support.StringTable2.GetString(12823)
         column.UnboundType = CType(Support.ResourceReader.ReadInt32(18024), DevExpress.Data.UnboundColumnType)
         column.AppearanceCell.TextOptions.HAlignment = CType(Support.ResourceReader.ReadInt32(18028), DevExpress.Utils.HorzAlignment)
         column.AppearanceHeader.TextOptions.HAlignment = CType(Support.ResourceReader.ReadInt32(18032), DevExpress.Utils.HorzAlignment)
         column.Visible = Support.ResourceReader.ReadInt32(18036) <> 0
-        column = gvItems.Columns.AddField(Support.StringTable2.GetString(27452))
+        column = SplitsView.Columns.AddField(Support.StringTable2.GetString(27452))
         column.Caption = Support.StringTable2.GetString(27467)
         column.UnboundType = CType(Support.ResourceReader.ReadInt32(18040), DevExpress.Data.UnboundColumnType)
         column.AppearanceCell.TextOptions.HAlignment = CType(Support.ResourceReader.ReadInt32(18044), DevExpress.Utils.HorzAlignment)
         column.AppearanceHeader.TextOptions.HAlignment = CType(Support.ResourceReader.ReadInt32(18048), DevExpress.Utils.HorzAlignment)
         column.Visible = Support.ResourceReader.ReadInt32(18052) <> 0
-        column = gvItems.Columns.AddField(Support.StringTable2.GetString(17201))
+        column = SplitsView.Columns.AddField(Support.StringTable2.GetString(17201))
         column.FieldName = Support.StringTable2.GetString(17201)
         column.Caption = Support.StringTable2.GetString(27496)
         column.UnboundType = CType(Support.ResourceReader.ReadInt32(18056), DevExpress.Data.UnboundColumnType)
@@ -67,7 +67,7 @@ Partial Class frmCashToInvoice
         column.AppearanceCell.TextOptions.HAlignment = CType(Support.ResourceReader.ReadInt32(18064), DevExpress.Utils.HorzAlignment)
         column.AppearanceHeader.TextOptions.HAlignment = CType(Support.ResourceReader.ReadInt32(18068), DevExpress.Utils.HorzAlignment)
         column.Visible = Support.ResourceReader.ReadInt32(18072) <> 0
-        column = gvItems.Columns.AddField(Support.StringTable2.GetString(27584))
+        column = SplitsView.Columns.AddField(Support.StringTable2.GetString(27584))
         Dim mainView As GridView
         With column
             .Caption = Support.StringTable2.GetString(13209)
@@ -79,7 +79,7 @@ Partial Class frmCashToInvoice
             column.Visible = Support.ResourceReader.ReadInt32(18092) <> 0
         End With
         ' CType throws an InvalidCastException if the main view is not a GridView.
-        mainView = CType(gcItems.MainView, GridView)
+        mainView = CType(Splits.MainView, GridView)
         ' AppearanceObject.DefaultFont is shared. It changes the default font for every DevExpress
         ' control that uses it, not only this grid, so this line must stay before the per-view
         ' fonts below if those are to override it.
@@ -90,7 +90,7 @@ Partial Class frmCashToInvoice
             .OptionsCustomization.AllowColumnMoving = Support.ResourceReader.ReadInt32(18108) <> 0
             .OptionsCustomization.AllowGroup = Support.ResourceReader.ReadInt32(18112) <> 0
         End With
-        With gvItems
+        With SplitsView
             .RowHeight = Support.ResourceReader.ReadInt32(18116)
             .ColumnPanelRowHeight = Support.ResourceReader.ReadInt32(18120)
             ' The integer is cast to the FontStyle flags enum, so values combine. For example, 3

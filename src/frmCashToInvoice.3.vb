@@ -73,7 +73,7 @@ Partial Public Class frmCashToInvoice
         txtSearch.Text = ""
         txtSearch.Focus()
 
-        lblCount.Text = StringTable2.GetString(29531) & CStr(c) & StringTable2.GetString(29550)
+        lblRecordCount.Text = StringTable2.GetString(29531) & CStr(c) & StringTable2.GetString(29550)
 
         Return _cashInvoiceTable
     End Function

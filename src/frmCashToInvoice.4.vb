@@ -11,19 +11,19 @@ Partial Public Class frmCashToInvoice
         Dim answer As Byte
         ' The same view check runs again after confirmation; when it matches, nothing in this
         ' method runs.
-        Dim condition As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(grdCashToInvoice))) = Support.ConstantTable.ReadInt32(18388)
+        Dim condition As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18388)
         If condition Then
         Else
             ' Read from the row and column picked by index 18392 and converted to Long, so a
             ' fractional value is not kept as read.
-            _lastCashAmount = Support.ExpiryMonitor.Call(Support.Holder067.Invoke(gvCashToInvoice, Support.ProtectedSelfHolder115.Invoke(gvCashToInvoice)(Support.ConstantTable.ReadInt32(18392)), Support.StringTable2.GetString(27322)))
+            _lastCashAmount = Support.ExpiryMonitor.Call(Support.Holder067.Invoke(SplitsView, Support.ProtectedSelfHolder115.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18392)), Support.StringTable2.GetString(27322)))
             ' Stops before any prompt when the amount fails either test, so no bill number is read
             ' and no flags are touched.
             condition = Support.Holder011.Call(CObj(_lastCashAmount)) Or (If(_lastCashAmount > Support.ConstantTable.ReadInt32(18396), 1, 0) = Support.ConstantTable.ReadInt32(18400))
             If condition Then
                 Exit Sub
             End If
-            billNumber = Support.SharedHolder062.Call(Support.Holder067.Invoke(gvCashToInvoice, Support.ProtectedSelfHolder115.Invoke(gvCashToInvoice)(Support.ConstantTable.ReadInt32(18404)), Support.StringTable2.GetString(17092)))
+            billNumber = Support.SharedHolder062.Call(Support.Holder067.Invoke(SplitsView, Support.ProtectedSelfHolder115.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18404)), Support.StringTable2.GetString(17092)))
             ' The bill number sits between two fixed strings in the prompt; the result is narrowed
             ' to Byte before comparing.
             answer = CByte(Support.SharedHolder117.Call(Support.InstanceHolder095.Call(Support.StringTable2.GetString(38509), billNumber, Support.StringTable2.GetString(38592)), Support.StringTable2.GetString(38629), CType(Support.ConstantTable.ReadInt32(18408), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18412), MessageBoxIcon), CType(Support.ConstantTable.ReadInt32(18416), MessageBoxDefaultButton)))
@@ -31,7 +31,7 @@ Partial Public Class frmCashToInvoice
             If condition Then
                 ' Checked again after the prompt, so the module flags are left unchanged if the
                 ' view state changed while the dialog was open.
-                If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(grdCashToInvoice))) = Support.ConstantTable.ReadInt32(18424) Then
+                If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18424) Then
                     Exit Sub
                 End If
                 ' All three module flags are set before the detail screen opens, so that screen
@@ -53,7 +53,7 @@ Partial Public Class frmCashToInvoice
             Support.ServiceChargeHolder.Invoke(detailForm, Support.ConstantTable.ReadInt32(18448) <> 0)
             detailForm = Support.InvoiceDetailFormHolder.EmptyInvoice
         Else
-            Dim dialogAnswer As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.PendingDialog)
+            Dim dialogAnswer As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.Instance)
             ' This form closes before the new detail screen is parented, docked and shown.
             Support.SelfHolder089.Call()
             Support.FormCloser.Invoke(Me)
@@ -68,7 +68,7 @@ Partial Public Class frmCashToInvoice
 
     Private Sub RefreshView(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Columns and summaries are set after binding, so they apply to the newly bound table.
-        Support.GridBinder.Invoke(grdCashToInvoice, BuildInvoiceTable(Support.ConstantTable.ReadInt32(18460) <> 0, Support.ConstantTable.ReadInt32(18464)))
+        Support.GridBinder.Invoke(Splits, BuildInvoiceTable(Support.ConstantTable.ReadInt32(18460) <> 0, Support.ConstantTable.ReadInt32(18464)))
         ConfigureGridColumns()
         ConfigureGridSummaries()
     End Sub
@@ -76,7 +76,7 @@ Partial Public Class frmCashToInvoice
     Private Sub ConvertCashToInvoiceFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Same view check as the conversion itself, so a menu click on an empty state does
         ' nothing.
-        If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(grdCashToInvoice))) = Support.ConstantTable.ReadInt32(18468) Then
+        If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
         Else
             ConvertCashToInvoice(Support.ReportSourceResolver.Call(sender), e)
         End If
@@ -84,7 +84,7 @@ Partial Public Class frmCashToInvoice
 
     Private Sub FilterAmountKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         ' The filter is applied only when both text checks on the box pass.
-        Dim condition As Boolean = Support.SlotHolder106.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtFilter)), "", Support.ConstantTable.ReadInt32(18472) <> 0) = Support.ConstantTable.ReadInt32(18476) Or Support.EmptyStringCheck.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtFilter))) = Support.ConstantTable.ReadInt32(18480)
+        Dim condition As Boolean = Support.SlotHolder106.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch)), "", Support.ConstantTable.ReadInt32(18472) <> 0) = Support.ConstantTable.ReadInt32(18476) Or Support.EmptyStringCheck.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch))) = Support.ConstantTable.ReadInt32(18480)
         If condition Then
         Else
             ' Only one key character triggers the filter; other keys pass through untouched.
@@ -93,10 +93,10 @@ Partial Public Class frmCashToInvoice
                 Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(18488) <> 0)
                 ' Each removal is written back to the box, so the next line works on the already
                 ' shortened text.
-                Support.SlotHolder075.Invoke(txtFilter, Support.FiscalYearHolder.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtFilter)), Support.StringTable2.GetString(232), "", Support.ConstantTable.ReadInt32(18492), Support.ConstantTable.ReadInt32(18496), CType(Support.ConstantTable.ReadInt32(18500), CompareMethod)))
-                Support.SlotHolder075.Invoke(txtFilter, Support.FiscalYearHolder.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtFilter)), Support.StringTable2.GetString(10647), "", Support.ConstantTable.ReadInt32(18504), Support.ConstantTable.ReadInt32(18508), CType(Support.ConstantTable.ReadInt32(18512), CompareMethod)))
-                Support.SlotHolder075.Invoke(txtFilter, Support.FiscalYearHolder.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtFilter)), Support.StringTable2.GetString(10650), "", Support.ConstantTable.ReadInt32(18516), Support.ConstantTable.ReadInt32(18520), CType(Support.ConstantTable.ReadInt32(18524), CompareMethod)))
-                Support.GridBinder.Invoke(grdCashToInvoice, BuildInvoiceTable(Support.ConstantTable.ReadInt32(18528) <> 0, Support.ConstantTable.ReadInt32(18532)))
+                Support.SlotHolder075.Invoke(txtSearch, Support.FiscalYearHolder.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch)), Support.StringTable2.GetString(232), "", Support.ConstantTable.ReadInt32(18492), Support.ConstantTable.ReadInt32(18496), CType(Support.ConstantTable.ReadInt32(18500), CompareMethod)))
+                Support.SlotHolder075.Invoke(txtSearch, Support.FiscalYearHolder.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch)), Support.StringTable2.GetString(10647), "", Support.ConstantTable.ReadInt32(18504), Support.ConstantTable.ReadInt32(18508), CType(Support.ConstantTable.ReadInt32(18512), CompareMethod)))
+                Support.SlotHolder075.Invoke(txtSearch, Support.FiscalYearHolder.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch)), Support.StringTable2.GetString(10650), "", Support.ConstantTable.ReadInt32(18516), Support.ConstantTable.ReadInt32(18520), CType(Support.ConstantTable.ReadInt32(18524), CompareMethod)))
+                Support.GridBinder.Invoke(Splits, BuildInvoiceTable(Support.ConstantTable.ReadInt32(18528) <> 0, Support.ConstantTable.ReadInt32(18532)))
                 ConfigureGridColumns()
                 ConfigureGridSummaries()
             End If
@@ -112,42 +112,42 @@ Partial Public Class frmCashToInvoice
     End Sub
 
     Private Sub ConfigureGroupFooterSummary(ByVal sender As Object, ByVal e As EventArgs)
-        If Support.PanelRegistry.Invoke(gvCashToInvoice) = Support.ConstantTable.ReadInt32(18544) Then
+        If Support.PanelRegistry.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18544) Then
         Else
-            Support.GridRefresher.Invoke(gvCashToInvoice)
+            Support.GridRefresher.Invoke(SplitsView)
             ' Runs on the same summary collection that receives new items below, before anything
             ' is added.
-            Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(gvCashToInvoice))
+            Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(SplitsView))
             ' Both check boxes are set in every path, so the two options are applied together.
             Support.ExtraCharges.Invoke(chkGroupFooter, Support.ConstantTable.ReadInt32(18548) <> 0)
             Support.ExtraCharges.Invoke(chkDetailFooter, Support.ConstantTable.ReadInt32(18552) <> 0)
-            Support.ReceiptPrinter2.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(gvCashToInvoice), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18556) <> 0)
+            Support.ReceiptPrinter2.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18556) <> 0)
         End If
     End Sub
 
     Private Sub ConfigureDetailFooterSummary(ByVal sender As Object, ByVal e As EventArgs)
-        If Support.PanelRegistry.Invoke(gvCashToInvoice) = Support.ConstantTable.ReadInt32(18560) Then
+        If Support.PanelRegistry.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18560) Then
         Else
-            Support.GridRefresher.Invoke(gvCashToInvoice)
-            Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(gvCashToInvoice))
+            Support.GridRefresher.Invoke(SplitsView)
+            Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(SplitsView))
             Support.ExtraCharges.Invoke(chkGroupFooter, Support.ConstantTable.ReadInt32(18564) <> 0)
             Support.ExtraCharges.Invoke(chkDetailFooter, Support.ConstantTable.ReadInt32(18568) <> 0)
-            Support.SlotHolder144.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(gvCashToInvoice), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18572))
-            Support.ReceiptPrinter2.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(gvCashToInvoice), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18576) <> 0)
+            Support.SlotHolder144.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18572))
+            Support.ReceiptPrinter2.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18576) <> 0)
             ' The footer mode is set before the items are added.
-            Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(gvCashToInvoice), CType(Support.ConstantTable.ReadInt32(18580), GroupFooterShowMode))
+            Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(SplitsView), CType(Support.ConstantTable.ReadInt32(18580), GroupFooterShowMode))
             ' The first item uses the same column key as the footer change above.
             Dim firstItem As GridGroupSummaryItem = Support.Holder120.Call()
             Support.Holder084.Invoke(firstItem, Support.StringTable2.GetString(17178))
             Support.SummaryTypeSetter.Invoke(firstItem, CType(Support.ConstantTable.ReadInt32(18584), SummaryItemType))
-            Dim firstIndex As Integer = Support.ItemHolder.Invoke(Support.QuantityRounder.Invoke(gvCashToInvoice), firstItem)
+            Dim firstIndex As Integer = Support.ItemHolder.Invoke(Support.QuantityRounder.Invoke(SplitsView), firstItem)
             Dim secondItem As GridGroupSummaryItem = Support.Holder120.Call()
             Support.Holder084.Invoke(secondItem, Support.StringTable2.GetString(27584))
             Support.SummaryTypeSetter.Invoke(secondItem, CType(Support.ConstantTable.ReadInt32(18588), SummaryItemType))
             ' Only the second item gets a display format and is tied to its own column.
             Support.ScheduleHolder.Invoke(secondItem, Support.StringTable2.GetString(31930))
-            Support.QuarryHolder.Invoke(secondItem, Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(gvCashToInvoice), Support.StringTable2.GetString(27584)))
-            Dim secondIndex As Integer = Support.ItemHolder.Invoke(Support.QuantityRounder.Invoke(gvCashToInvoice), secondItem)
+            Support.QuarryHolder.Invoke(secondItem, Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(27584)))
+            Dim secondIndex As Integer = Support.ItemHolder.Invoke(Support.QuantityRounder.Invoke(SplitsView), secondItem)
         End If
     End Sub
 End Class

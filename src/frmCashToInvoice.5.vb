@@ -34,73 +34,73 @@ Partial Public Class frmCashToInvoice
             Req = Req & "WHERE tbItemxClient.ITCL_CLTID=" & CashConractID
             SqlText = Req
             ' Clearing first keeps columns from a previous load out of the rebuilt grid.
-            gvArticles.Columns.Clear()
+            SplitsView.Columns.Clear()
             ConfigureGridColumns()
-            GridIView = CType(gcArticles.MainView, GridView)
+            GridIView = CType(Splits.MainView, GridView)
             ReqtSql = ConstruireChampGrid(SqlText, Me, GridIView, False)
             ' Column setup below runs even when ConstruireChampGrid returns ErreurSQL; if the
             ' named columns are missing, the lookups fail and the error reaches the message box.
             If ReqtSql <> ErreurSQL Then
-                ConfigGrid(gcArticles, gvArticles)
+                ConfigGrid(Splits, SplitsView)
             End If
-            gvArticles.Columns("ITM_Designation1").OptionsColumn.AllowEdit = False
-            gvArticles.Columns("ITM_Designation1").OptionsColumn.AllowFocus = True
-            gvArticles.Columns("ITM_Designation1").OptionsColumn.ReadOnly = True
-            gvArticles.Columns("ITM_Designation1").Caption = "Article"
-            gvArticles.Columns("ITM_Designation1").Width = 50
-            gvArticles.Columns("ITM_Designation1").Visible = True
+            SplitsView.Columns("ITM_Designation1").OptionsColumn.AllowEdit = False
+            SplitsView.Columns("ITM_Designation1").OptionsColumn.AllowFocus = True
+            SplitsView.Columns("ITM_Designation1").OptionsColumn.ReadOnly = True
+            SplitsView.Columns("ITM_Designation1").Caption = "Article"
+            SplitsView.Columns("ITM_Designation1").Width = 50
+            SplitsView.Columns("ITM_Designation1").Visible = True
 
-            gvArticles.Columns("Published").OptionsColumn.AllowEdit = False
-            gvArticles.Columns("Published").OptionsColumn.AllowFocus = True
-            gvArticles.Columns("Published").OptionsColumn.ReadOnly = True
-            gvArticles.Columns("Published").Caption = "Dispo"
-            gvArticles.Columns("Published").Width = 20
-            gvArticles.Columns("Published").Visible = True
+            SplitsView.Columns("Published").OptionsColumn.AllowEdit = False
+            SplitsView.Columns("Published").OptionsColumn.AllowFocus = True
+            SplitsView.Columns("Published").OptionsColumn.ReadOnly = True
+            SplitsView.Columns("Published").Caption = "Dispo"
+            SplitsView.Columns("Published").Width = 20
+            SplitsView.Columns("Published").Visible = True
 
-            gvArticles.Columns("ITCL_DefaultPrice").OptionsColumn.AllowEdit = False
-            gvArticles.Columns("ITCL_DefaultPrice").OptionsColumn.AllowFocus = True
-            gvArticles.Columns("ITCL_DefaultPrice").OptionsColumn.ReadOnly = False
-            gvArticles.Columns("ITCL_DefaultPrice").Caption = "Pu HT"
-            gvArticles.Columns("ITCL_DefaultPrice").Width = 20
-            gvArticles.Columns("ITCL_DefaultPrice").Visible = True
+            SplitsView.Columns("ITCL_DefaultPrice").OptionsColumn.AllowEdit = False
+            SplitsView.Columns("ITCL_DefaultPrice").OptionsColumn.AllowFocus = True
+            SplitsView.Columns("ITCL_DefaultPrice").OptionsColumn.ReadOnly = False
+            SplitsView.Columns("ITCL_DefaultPrice").Caption = "Pu HT"
+            SplitsView.Columns("ITCL_DefaultPrice").Width = 20
+            SplitsView.Columns("ITCL_DefaultPrice").Visible = True
 
             ConfigureGridSummaries()
             ' These fields are loaded but hidden; Published already combines the stock and
             ' reserved quantities.
-            gvArticles.Columns("ITM_StockQuantity").Visible = False
-            gvArticles.Columns("ITM_ReservedQuantity").Visible = False
-            gvArticles.Columns("ITM_IsStockManaged").Visible = False
-            gvArticles.Columns("ITCL_DefaultPrice").DisplayFormat.FormatType = FormatType.Numeric
+            SplitsView.Columns("ITM_StockQuantity").Visible = False
+            SplitsView.Columns("ITM_ReservedQuantity").Visible = False
+            SplitsView.Columns("ITM_IsStockManaged").Visible = False
+            SplitsView.Columns("ITCL_DefaultPrice").DisplayFormat.FormatType = FormatType.Numeric
             ' Always two decimals with group separators, e.g. 1234.5 shows as 1,234.50.
-            gvArticles.Columns("ITCL_DefaultPrice").DisplayFormat.FormatString = "###,###,##0.#0"
+            SplitsView.Columns("ITCL_DefaultPrice").DisplayFormat.FormatString = "###,###,##0.#0"
 
 
-            gvArticles.Columns("Published").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
-            gvArticles.Columns("Published").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+            SplitsView.Columns("Published").SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
+            SplitsView.Columns("Published").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
 
-            ParamColsGrid(gcArticles)
+            ParamColsGrid(Splits)
             ' Only the column at index 0 gets RowNumUnboundExpr, so changing the select list or
             ' column setup order moves it.
-            gvArticles.Columns(0).UnboundExpression = RowNumUnboundExpr
-            gvArticles.Columns("Published").Summary.Clear()
-            gvArticles.GroupSummary.Clear()
-            gvArticles.Columns("Published").SummaryItem.SummaryType = SummaryItemType.Count
-            gvArticles.Columns("Published").SummaryItem.FieldName = "Published"
-            gvArticles.Columns("Published").SummaryItem.DisplayFormat = GetTooltip(30170)
-            gvArticles.Columns("Published").Summary.Add(SummaryItemType.Count, "Published", "Dispo")
+            SplitsView.Columns(0).UnboundExpression = RowNumUnboundExpr
+            SplitsView.Columns("Published").Summary.Clear()
+            SplitsView.GroupSummary.Clear()
+            SplitsView.Columns("Published").SummaryItem.SummaryType = SummaryItemType.Count
+            SplitsView.Columns("Published").SummaryItem.FieldName = "Published"
+            SplitsView.Columns("Published").SummaryItem.DisplayFormat = StringTable2.GetString(30170)
+            SplitsView.Columns("Published").Summary.Add(SummaryItemType.Count, "Published", "Dispo")
 
-            gvArticles.GroupSummary.Clear()
-            gvArticles.GroupSummary.Add(SummaryItemType.Count, "Published", gvArticles.Columns("Published"), GetTooltip(30170))
-            gvArticles.Columns("Published").Caption = "Dispo"
+            SplitsView.GroupSummary.Clear()
+            SplitsView.GroupSummary.Add(SummaryItemType.Count, "Published", SplitsView.Columns("Published"), StringTable2.GetString(30170))
+            SplitsView.Columns("Published").Caption = "Dispo"
 
-            gvArticles.OptionsSelection.EnableAppearanceFocusedCell = True
-            gvArticles.OptionsSelection.EnableAppearanceFocusedRow = True
-            gvArticles.OptionsSelection.EnableAppearanceHideSelection = True
-            gvArticles.Columns("Published").SummaryItem.SetSummary(SummaryItemType.Count, GetTooltip(30170))
+            SplitsView.OptionsSelection.EnableAppearanceFocusedCell = True
+            SplitsView.OptionsSelection.EnableAppearanceFocusedRow = True
+            SplitsView.OptionsSelection.EnableAppearanceHideSelection = True
+            SplitsView.Columns("Published").SummaryItem.SetSummary(SummaryItemType.Count, StringTable2.GetString(30170))
             ' After this clear, the group count added above is the only summary still configured.
-            gvArticles.Columns("Published").Summary.Clear()
-            gvArticles.OptionsSelection.MultiSelect = True
-            gvArticles.OptionsLayout.StoreAppearance = True
+            SplitsView.Columns("Published").Summary.Clear()
+            SplitsView.OptionsSelection.MultiSelect = True
+            SplitsView.OptionsLayout.StoreAppearance = True
             Exit Sub
         Catch ex As Exception
             ' The error is only shown, so the grid can be left partly configured.

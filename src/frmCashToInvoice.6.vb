@@ -65,9 +65,9 @@ Partial Public Class frmCashToInvoice
             ' Only a name ending in ".xls" gets the old format; ".xlsx" ends in "xlsx", so it
             ' and any other ending take the xlsx branch.
             If Strings.Right(sfd.FileName, 4) = ".xls" Then
-                GridControl1.ExportToXls(sfd.FileName)
+                Splits.ExportToXls(sfd.FileName)
             Else
-                GridControl1.ExportToXlsx(sfd.FileName)
+                Splits.ExportToXlsx(sfd.FileName)
             End If
             ' Opens the exported file in whatever program Windows links to its extension.
             Dim exportProcess As Process = Process.Start(sfd.FileName)
@@ -80,7 +80,7 @@ Partial Public Class frmCashToInvoice
 
         Dim customerName As String
         Dim ans As Byte
-        If TryCast(GridControl1.MainView, GridView).RowCount = 0 Then Return
+        If TryCast(Splits.MainView, GridView).RowCount = 0 Then Return
         ' Only the first selected row is read, and its total is cut to a whole Long before the
         ' check below.
         _lastCashAmount = CLng(GridView1.GetRowCellValue(GridView1.GetSelectedRows()(0), "Total Amount"))
@@ -91,7 +91,7 @@ Partial Public Class frmCashToInvoice
         customerName = CStr(GridView1.GetRowCellValue(GridView1.GetSelectedRows()(0), "Customer"))
         ans = CByte(MessageBox.Show("Do you want to convert the cash bill of " & customerName & " to an invoice?", "Question", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1))
         If ans = DialogResult.Yes Then
-            If TryCast(GridControl1.MainView, GridView).RowCount = 0 Then
+            If TryCast(Splits.MainView, GridView).RowCount = 0 Then
                 Return
             End If
             DatabaseModule.IsDataLoaded = True
@@ -106,7 +106,7 @@ Partial Public Class frmCashToInvoice
 
         '/////////Button Click Event Code/////////
 
-        If TryCast(GridControl1.MainView, GridView).RowCount = 0 Then
+        If TryCast(Splits.MainView, GridView).RowCount = 0 Then
         End If
     End Sub
 
