@@ -107,9 +107,9 @@ Partial Class frmInvoiceDetail
         Try
 
             If chkCash.Checked = True Then
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New System.Data.OleDb.OleDbCommand("", DatabaseModule.Connection)
             Else
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New System.Data.OleDb.OleDbCommand("", DatabaseModule.Connection)
             End If
 
             DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.Command)

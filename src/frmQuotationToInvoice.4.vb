@@ -25,13 +25,13 @@ Partial Public Class frmQuotationToInvoice
                     Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(222541) &
                     Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28968) &
                     Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(29031) &
-                    RecordStore.Product.CompanyId & StringTable2.GetString(229899)
+                    RecordStore.Defaults.MasterCompanyId & StringTable2.GetString(229899)
             Else
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(229986) & lngSelectedQuotationId &
-                    StringTable2.GetString(38279) & RecordStore.Product.CompanyId & StringTable2.GetString(229899)
+                    StringTable2.GetString(38279) & RecordStore.Defaults.MasterCompanyId & StringTable2.GetString(229899)
             End If
         Else
-            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(38322) & RecordStore.Product.CompanyId & StringTable2.GetString(229899)
+            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(38322) & RecordStore.Defaults.MasterCompanyId & StringTable2.GetString(229899)
         End If
 
         _dataTable = New DataTable()
@@ -45,7 +45,7 @@ Partial Public Class frmQuotationToInvoice
         _dataTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
 
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(108996) Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New System.Data.OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
 
         lngRow = ResourceReader.ReadInt32(109000)

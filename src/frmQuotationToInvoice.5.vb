@@ -41,7 +41,7 @@ Partial Public Class frmQuotationToInvoice
         Else
             ' ShowDialog blocks here, so the detail form is created only after the wait dialog
             ' closes.
-            Dim _Result As DialogResult = My.Forms.frmPleaseWait.ShowDialog()
+            Dim _Result As DialogResult = My.Forms.frmProgressUpdate.ShowDialog()
             Application.DoEvents()
             Dim frmNew As frmInvoiceDetail = My.Forms.frmInvoiceDetail
             frmNew.MdiParent = My.Forms.frmMain
