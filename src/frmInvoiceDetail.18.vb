@@ -1,3 +1,5 @@
+Imports Support
+
 Partial Public Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
