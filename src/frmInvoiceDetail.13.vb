@@ -5,11 +5,11 @@ Partial Public Class frmInvoiceDetail
 
 #Region "Form Events"
 
-    Private Sub InvoiceDetailFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub InvoiceDetailFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         SlotHolder062.Execute(Me)
         XericHolder.Invoke(Me)
     End Sub
-    Private Sub InvoiceDetailKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub InvoiceDetailKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Any open frmProduct instance counts, whatever opened it.
         Dim frmProductOpened = (From form In ReminderQueue.Invoke().OfType(Of frmProduct)()).Any
         If frmProductOpened Then
@@ -39,7 +39,7 @@ Partial Public Class frmInvoiceDetail
         ' This runs after every key, whether or not a save was attempted.
         Holder043.Execute(txtProductCode)
     End Sub
-    Private Sub InvoiceDetailKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub InvoiceDetailKeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         Dim frmProductOpened = (From form In ReminderQueue.Invoke().OfType(Of frmProduct)()).Any
         If frmProductOpened Then
             FormCloser.Execute(ReportContext.ActiveDocument.ProductListForm)

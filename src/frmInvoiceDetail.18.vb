@@ -89,7 +89,7 @@ Partial Public Class frmInvoiceDetail
 
 
 #Region "Form Events"
-    Private Sub HandleCloseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleCloseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _closeButton.Click
         Me.Close()
     End Sub
 

@@ -97,10 +97,10 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleFormActivated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleFormActivated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
     End Sub
 
-    Private Sub HandleFormDeactivated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleFormDeactivated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Deactivate
     End Sub
 
     Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)

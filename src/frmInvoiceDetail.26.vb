@@ -14,7 +14,7 @@ Partial Public Class frmInvoiceDetail
     ''' touch the same controls in the same order, so a control added to one branch must be added to
     ''' the other too. Otherwise it keeps whatever state it had before.
     ''' </summary>
-    Private Sub chkInvoiceHideTotal_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkInvoiceHideTotal_CheckedChanged(sender As Object, e As EventArgs) Handles chkInvoiceHideTotal.CheckedChanged
 
         If Support.BoolConverter.Invoke(chkInvoiceHideTotal) Then
             ' Each amount is read, converted to a number and written back in this state's format.
@@ -98,7 +98,7 @@ Partial Public Class frmInvoiceDetail
     ''' When the field is left empty or its text fails the second check, it gets a default value.
     ''' The field is then always reformatted, so it never keeps raw typed text after focus leaves.
     ''' </summary>
-    Private Sub txtClass4_Leave(sender As Object, e As EventArgs)
+    Private Sub txtClass4_Leave(sender As Object, e As EventArgs) Handles txtClass4.Leave
 
         ' The default is written first so the conversion on the next line works on it instead of
         ' on the empty or rejected text. VB's Or evaluates both checks every time.
@@ -113,7 +113,7 @@ Partial Public Class frmInvoiceDetail
     ''' This follows the same rule as txtClass4_Leave: a default on empty or rejected text, then a
     ''' reformat.
     ''' </summary>
-    Private Sub txtClass1_Leave(sender As Object, e As EventArgs)
+    Private Sub txtClass1_Leave(sender As Object, e As EventArgs) Handles txtClass1.Leave
 
         If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass1), "", Support.ResourceReader.ReadInt32(73504) <> 0) = Support.ResourceReader.ReadInt32(73508) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtClass1)) = Support.ResourceReader.ReadInt32(73512) Then Support.SlotHolder075.Invoke(txtClass1, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtClass1, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass1)), Support.StringTable2.GetString(10638)))
@@ -124,7 +124,7 @@ Partial Public Class frmInvoiceDetail
     ''' This follows the same rule as txtClass4_Leave: a default on empty or rejected text, then a
     ''' reformat.
     ''' </summary>
-    Private Sub txtClass2_Leave(sender As Object, e As EventArgs)
+    Private Sub txtClass2_Leave(sender As Object, e As EventArgs) Handles txtClass2.Leave
 
         If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass2), "", Support.ResourceReader.ReadInt32(73516) <> 0) = Support.ResourceReader.ReadInt32(73520) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtClass2)) = Support.ResourceReader.ReadInt32(73524) Then Support.SlotHolder075.Invoke(txtClass2, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtClass2, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass2)), Support.StringTable2.GetString(10638)))

@@ -13,7 +13,7 @@ Partial Class frmInvoiceDetail
         txtDiscountU.Text = Format(CDbl(txtDiscountU.Text), Support.StringTable2.GetString(10638))
     End Sub
 
-    Private Sub MoveSelectedRowUp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MoveSelectedRowUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles _btnMoveUp.Click
         If _dataGridView.RowCount = 0 Then Exit Sub
         Try
             With _dataGridView
@@ -33,7 +33,7 @@ Partial Class frmInvoiceDetail
         End Try
     End Sub
 
-    Private Sub MoveSelectedRowDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MoveSelectedRowDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles _btnMoveDown.Click
         If _dataGridView.RowCount = 0 Then Exit Sub
         Try
             With _dataGridView
@@ -54,7 +54,7 @@ Partial Class frmInvoiceDetail
 
 #Region "Tab Control Form"
 
-    Private Sub OnInvoiceTabChanged(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs)
+    Private Sub OnInvoiceTabChanged(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs) Handles _invoiceTabs.SelectedTabChanged
         ' Any other tab index leaves both panels' visibility unchanged.
         Select Case _invoiceTabs.SelectedTabIndex
             Case 0

@@ -4,7 +4,7 @@ Imports Support
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Me.Font = New System.Drawing.Font(Font.FontFamily.Name, CSng(16 * 1), Font.Style, Font.Unit, Font.GdiCharSet)
         Me.KeyPreview = True
         Me.MaximizeBox = False

@@ -13,7 +13,7 @@ Partial Public Class frmQuotationToInvoice
         chk = CheckEdit_IsSONeeded(chkAircraftOrder.Checked)
     End Sub
 
-    Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         clear()
 
@@ -22,7 +22,7 @@ Partial Public Class frmQuotationToInvoice
 
     End Sub
 
-    Private Sub HandleKeyShortcuts(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyShortcuts(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim kEnter As Keys = e.KeyCode
 
         Select Case kEnter
@@ -47,7 +47,7 @@ Partial Public Class frmQuotationToInvoice
 
     End Sub
 
-    Private Sub InitializeLayout(sender As Object, e As EventArgs)
+    Private Sub InitializeLayout(sender As Object, e As EventArgs) Handles MyBase.Load
 
         LabelX1.Font = New Font(UdfSettings.strSixthFont, UdfSettings.intFifthFontSize, FontStyle.Regular, GraphicsUnit.Point, CType(UdfSettings.intFifthFontCharSet, Byte))
 
