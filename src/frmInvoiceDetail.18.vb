@@ -1,3 +1,5 @@
+Imports Support
+
 Partial Public Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
@@ -87,7 +89,7 @@ Partial Public Class frmInvoiceDetail
 
 
 #Region "Form Events"
-    Private Sub HandleCloseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleCloseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles _closeButton.Click
         Me.Close()
     End Sub
 

@@ -4,7 +4,7 @@ Imports Support
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Me.Font = New System.Drawing.Font(Font.FontFamily.Name, CSng(16 * 1), Font.Style, Font.Unit, Font.GdiCharSet)
         Me.KeyPreview = True
         Me.MaximizeBox = False
@@ -107,9 +107,9 @@ Partial Class frmInvoiceDetail
         Try
 
             If chkCash.Checked = True Then
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New System.Data.OleDb.OleDbCommand("", DatabaseModule.Connection)
             Else
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New System.Data.OleDb.OleDbCommand("", DatabaseModule.Connection)
             End If
 
             DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.Command)
