@@ -16,7 +16,7 @@ Partial Public Class frmReceivedDetail
                     grvItem.DeleteSelectedRows()
                 Else
                     productName = grvItem.GetFocusedRowCellValue(grvItemSecColProName)
-                    If grvBatch.Visible = False Then
+                    If dgvData.Visible = False Then
                         Dim result As DialogResult = MessageBox.Show(ResourceStr.deleteMsg + " [" + productName + "]", _
                                               ResourceStr.conDelete, _
                                               MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
