@@ -139,7 +139,7 @@ Partial Public Class frmReceivedDetail
         Dim r As DialogResult = MeterHolder.Invoke(frmListAllContacs)
         If EmptyStringCheck.Apply(DatabaseModule.UserName) > ResourceReader.ReadInt32(119824) Or If(SlotHolder106.Apply(SelfHolder042.Apply(DatabaseModule.UserName), "", ResourceReader.ReadInt32(119828) <> 0) = ResourceReader.ReadInt32(119832), 1, 0) = ResourceReader.ReadInt32(119836) Then
             ' The selection is applied only if one of the two checks on the returned name passes.
-            LoadReceivedDetail2(DatabaseModule.UserName)
+            LoadReceivedDetail(DatabaseModule.UserName)
         End If
         ' Cleared again so later readers of the shared field do not see this pick.
         DatabaseModule.UserName = ""

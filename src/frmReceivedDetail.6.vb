@@ -53,28 +53,28 @@ Partial Public Class frmReceivedDetail
 
         Select Case Me.cmbTaxType.SelectedIndex
             Case 0
-                Me.txtVatTot.Text = Support.StringTable2.GetString(10638)
-                Me.txtGrandTot.Text = Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) + CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062))
+                Me.txtVat.Text = Support.StringTable2.GetString(10638)
+                Me.txtNetTotal.Text = Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) + CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062))
             Case 1
                 dblVatRate = Support.ResourceReader.ReadDouble(117696)
                 dblVatRate = Support.ResourceReader.ReadDouble(117704) * Val(Me.txtVatRate.Text) / (Support.ResourceReader.ReadDouble(117712) + Val(Me.txtVatRate.Text))
-                Me.txtVatTot.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * dblVatRate / Support.ResourceReader.ReadDouble(117720), Support.StringTable2.GetString(9062))
+                Me.txtVat.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * dblVatRate / Support.ResourceReader.ReadDouble(117720), Support.StringTable2.GetString(9062))
                 Me.txtGrandTotal.Text = Format(dblTotalAmt, Support.StringTable2.GetString(9062))
                 ' In this mode VAT is split out and then added back. The grand total stays at net
                 ' minus bill discount, apart from rounding.
-                dblNet = CDbl(Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) - CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062)))
-                Me.txtGrandTot.Text = Format(dblNet + CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062))
+                dblNet = CDbl(Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) - CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062)))
+                Me.txtNetTotal.Text = Format(dblNet + CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062))
             Case 2
-                Me.txtVatTot.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * Val(Me.txtVatRate.Text) / Support.ResourceReader.ReadDouble(117728), Support.StringTable2.GetString(9062))
-                Me.txtGrandTot.Text = Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) + CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062))
+                Me.txtVat.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * Val(Me.txtVatRate.Text) / Support.ResourceReader.ReadDouble(117728), Support.StringTable2.GetString(9062))
+                Me.txtNetTotal.Text = Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) + CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062))
             Case 3
                 dblVatFactor = Support.ResourceReader.ReadDouble(117736)
                 dblVatFactor = Val(Me.txtVatRate.Text) / Support.ResourceReader.ReadDouble(117744)
-                Me.txtVatTot.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * dblVatFactor, Support.StringTable2.GetString(9062))
+                Me.txtVat.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * dblVatFactor, Support.StringTable2.GetString(9062))
                 Me.txtGrandTotal.Text = Format(dblTotalAmt, Support.StringTable2.GetString(9062))
                 dblNetAmt = CDbl(Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text), Support.StringTable2.GetString(9062)))
                 ' Here VAT is subtracted from the grand total, unlike the other modes.
-                Me.txtGrandTot.Text = Format(dblNetAmt - CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062))
+                Me.txtNetTotal.Text = Format(dblNetAmt - CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062))
         End Select
     End Sub
 
@@ -96,8 +96,8 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs)
-        Me.UnLockedBy()
-        clsScript.CloseWindows(Me)
+        Support.SlotHolder062.Invoke(Me)
+        Support.XericHolder.Invoke(Me)
     End Sub
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs)

@@ -2,14 +2,16 @@ Partial Public Class frmReceivedDetail
     Inherits System.Windows.Forms.Form
 
     Private Sub OnFormKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+        Dim productName As String
+        Dim productId As Object = grvItem.GetFocusedRowCellValue(grvItemSecColProId)
         ' An open product window is switched to view mode on every key, not just Delete.
-        Dim frm = From c As Form In frmMDI.MdiChildren.OfType(Of frmProduct)()
+        Dim frm = From c As Form In Support.ReportContext.ActiveDocument.MainWindow.MdiChildren.OfType(Of frmProduct)()
         If frm.Count > 0 Then
-            frmProduct.wasSelected(enuFormAction.VIEW)
+            frmProduct.wasSelected(Support.enuFormAction.VIEW)
         End If
         If e.KeyCode = Keys.Delete Then
             If isEditing = True Then
-                msg.frmMessage.showMsgBox(ResourceStr.invalidAction)
+                MessageBox.Show(ResourceStr.invalidAction)
             Else
                 ' A row without a product name is removed without confirmation.
                 If grvItem.GetFocusedRowCellValue(grvItemSecColProName) = "" Then
@@ -49,11 +51,12 @@ Partial Public Class frmReceivedDetail
         Support.StringDateHelpers.ClearInputLanguages()
     End Sub
     Private Sub OnFormKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+        Dim keyPress As TextBox
         If grdItem.Visible = True Then
             ' Any keystroke puts an open product window into new mode.
-            Dim frm = From c As Form In frmMDI.MdiChildren.OfType(Of frmProduct)()
+            Dim frm = From c As Form In Support.ReportContext.ActiveDocument.MainWindow.MdiChildren.OfType(Of frmProduct)()
             If frm.Count > 0 Then
-                frmProduct.wasSelected(enuFormAction.NEW)
+                frmProduct.wasSelected(Support.enuFormAction.NEW)
             End If
             ' Like treats the name box text as the pattern. Copying is skipped when it matches or
             ' when the batch or price editor has focus.

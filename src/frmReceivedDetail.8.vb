@@ -73,7 +73,7 @@ Partial Public Class frmReceivedDetail
 
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(237274)
-                Dim result As DialogResult = My.Forms.frmMessage.ShowDialog()
+                Dim result As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.MessageForm)
 
         End Select
     End Sub

@@ -46,7 +46,7 @@ Partial Public Class frmReceivedDetail
     End Sub
     Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If BoolConverter.Invoke(chkShowDetail) Then
-            LoadDetails()
+            txtDetail.Text = SaveDescription()
             DepositHolder.Invoke(txtDetail, ResourceReader.ReadInt32(118208) <> 0)
         Else
             ' Unchecking clears the text before the state change, so no stale details remain.

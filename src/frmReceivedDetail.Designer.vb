@@ -26,6 +26,8 @@ Partial Class frmReceivedDetail
     Friend WithEvents TotalLabel3 As System.Windows.Forms.Label
     Friend WithEvents TotalBox As System.Windows.Forms.TextBox
 
+    Friend WithEvents txtReceiveValue As System.Windows.Forms.TextBox
+    Friend WithEvents CurrencyTextBoxX10 As System.Windows.Forms.TextBox
     Friend WithEvents txtRec As System.Windows.Forms.TextBox
     Friend WithEvents txtDetail As System.Windows.Forms.TextBox
     Friend WithEvents txtReceivedEntry As System.Windows.Forms.TextBox
@@ -40,6 +42,7 @@ Partial Class frmReceivedDetail
     Friend WithEvents CurrencyTextBoxX32 As System.Windows.Forms.TextBox
     Friend WithEvents grdItemTxtProName As System.Windows.Forms.TextBox
     Friend WithEvents grdItemTxtPrice As System.Windows.Forms.TextBox
+    Friend WithEvents LabelX161 As System.Windows.Forms.Label
     Friend WithEvents lblSaved As System.Windows.Forms.Label
     Friend WithEvents lblNotSaved As System.Windows.Forms.Label
     Friend WithEvents lblStaticTaxableP As System.Windows.Forms.Label
@@ -130,6 +133,8 @@ Partial Class frmReceivedDetail
         Me.txtCusProvince = New System.Windows.Forms.TextBox()
         Me.txtEmployeeName = New System.Windows.Forms.TextBox()
         Me.txtRemark = New System.Windows.Forms.TextBox()
+        Me.txtVat = New System.Windows.Forms.TextBox()
+        Me.txtNetTotal = New System.Windows.Forms.TextBox()
         Me.optDiscountBaht = New System.Windows.Forms.RadioButton()
         Me.optDiscountPercent = New System.Windows.Forms.RadioButton()
         Me.chkVatInclude = New System.Windows.Forms.CheckBox()
@@ -139,6 +144,8 @@ Partial Class frmReceivedDetail
         Me.cmbTaxType = New System.Windows.Forms.ComboBox()
         Me.dtpDateInvoice = New System.Windows.Forms.DateTimePicker()
         Me.dtpDateReceived = New System.Windows.Forms.DateTimePicker()
+        Me.txtReceiveValue = New System.Windows.Forms.TextBox()
+        Me.CurrencyTextBoxX10 = New System.Windows.Forms.TextBox()
         Me.txtRec = New System.Windows.Forms.TextBox()
         Me.txtDetail = New System.Windows.Forms.TextBox()
         Me.txtReceivedEntry = New System.Windows.Forms.TextBox()
@@ -153,6 +160,7 @@ Partial Class frmReceivedDetail
         Me.CurrencyTextBoxX32 = New System.Windows.Forms.TextBox()
         Me.grdItemTxtProName = New System.Windows.Forms.TextBox()
         Me.grdItemTxtPrice = New System.Windows.Forms.TextBox()
+        Me.LabelX161 = New System.Windows.Forms.Label()
         Me.lblSaved = New System.Windows.Forms.Label()
         Me.lblNotSaved = New System.Windows.Forms.Label()
         Me.lblStaticTaxableP = New System.Windows.Forms.Label()
@@ -270,6 +278,8 @@ Partial Class frmReceivedDetail
         Me.Panel1.Controls.Add(Me.txtCusProvince)
         Me.Panel1.Controls.Add(Me.txtEmployeeName)
         Me.Panel1.Controls.Add(Me.txtRemark)
+        Me.Panel1.Controls.Add(Me.txtVat)
+        Me.Panel1.Controls.Add(Me.txtNetTotal)
         Me.Panel1.Controls.Add(Me.optDiscountBaht)
         Me.Panel1.Controls.Add(Me.optDiscountPercent)
         Me.Panel1.Controls.Add(Me.chkVatInclude)
@@ -279,6 +289,8 @@ Partial Class frmReceivedDetail
         Me.Panel1.Controls.Add(Me.cmbTaxType)
         Me.Panel1.Controls.Add(Me.dtpDateInvoice)
         Me.Panel1.Controls.Add(Me.dtpDateReceived)
+        Me.Panel1.Controls.Add(Me.txtReceiveValue)
+        Me.Panel1.Controls.Add(Me.CurrencyTextBoxX10)
         Me.Panel1.Controls.Add(Me.txtRec)
         Me.Panel1.Controls.Add(Me.txtDetail)
         Me.Panel1.Controls.Add(Me.txtReceivedEntry)
@@ -293,6 +305,7 @@ Partial Class frmReceivedDetail
         Me.Panel1.Controls.Add(Me.CurrencyTextBoxX32)
         Me.Panel1.Controls.Add(Me.grdItemTxtProName)
         Me.Panel1.Controls.Add(Me.grdItemTxtPrice)
+        Me.Panel1.Controls.Add(Me.LabelX161)
         Me.Panel1.Controls.Add(Me.lblStaticTaxableP)
         Me.Panel1.Controls.Add(Me.grdItemLblQty)
         Me.Panel1.Controls.Add(Me.grdItemLblProId)
@@ -554,331 +567,367 @@ Partial Class frmReceivedDetail
         Me.txtRemark.Size = New System.Drawing.Size(185, 22)
         Me.txtRemark.TabIndex = 30
         '
+        'txtVat
+        '
+        Me.txtVat.Location = New System.Drawing.Point(8, 176)
+        Me.txtVat.Name = "txtVat"
+        Me.txtVat.Size = New System.Drawing.Size(185, 22)
+        Me.txtVat.TabIndex = 31
+        '
+        'txtNetTotal
+        '
+        Me.txtNetTotal.Location = New System.Drawing.Point(203, 176)
+        Me.txtNetTotal.Name = "txtNetTotal"
+        Me.txtNetTotal.Size = New System.Drawing.Size(185, 22)
+        Me.txtNetTotal.TabIndex = 32
+        '
         'optDiscountBaht
         '
-        Me.optDiscountBaht.Location = New System.Drawing.Point(8, 176)
+        Me.optDiscountBaht.Location = New System.Drawing.Point(398, 176)
         Me.optDiscountBaht.Name = "optDiscountBaht"
         Me.optDiscountBaht.Size = New System.Drawing.Size(185, 22)
-        Me.optDiscountBaht.TabIndex = 31
+        Me.optDiscountBaht.TabIndex = 33
         Me.optDiscountBaht.Text = "optDiscountBaht"
         Me.optDiscountBaht.UseVisualStyleBackColor = True
         '
         'optDiscountPercent
         '
-        Me.optDiscountPercent.Location = New System.Drawing.Point(203, 176)
+        Me.optDiscountPercent.Location = New System.Drawing.Point(593, 176)
         Me.optDiscountPercent.Name = "optDiscountPercent"
         Me.optDiscountPercent.Size = New System.Drawing.Size(185, 22)
-        Me.optDiscountPercent.TabIndex = 32
+        Me.optDiscountPercent.TabIndex = 34
         Me.optDiscountPercent.Text = "optDiscountPercent"
         Me.optDiscountPercent.UseVisualStyleBackColor = True
         '
         'chkVatInclude
         '
-        Me.chkVatInclude.Location = New System.Drawing.Point(398, 176)
+        Me.chkVatInclude.Location = New System.Drawing.Point(788, 176)
         Me.chkVatInclude.Name = "chkVatInclude"
         Me.chkVatInclude.Size = New System.Drawing.Size(185, 22)
-        Me.chkVatInclude.TabIndex = 33
+        Me.chkVatInclude.TabIndex = 35
         Me.chkVatInclude.Text = "chkVatInclude"
         Me.chkVatInclude.UseVisualStyleBackColor = True
         '
         'chkCusEng
         '
-        Me.chkCusEng.Location = New System.Drawing.Point(593, 176)
+        Me.chkCusEng.Location = New System.Drawing.Point(8, 204)
         Me.chkCusEng.Name = "chkCusEng"
         Me.chkCusEng.Size = New System.Drawing.Size(185, 22)
-        Me.chkCusEng.TabIndex = 34
+        Me.chkCusEng.TabIndex = 36
         Me.chkCusEng.Text = "chkCusEng"
         Me.chkCusEng.UseVisualStyleBackColor = True
         '
         'chkBangkok
         '
-        Me.chkBangkok.Location = New System.Drawing.Point(788, 176)
+        Me.chkBangkok.Location = New System.Drawing.Point(203, 204)
         Me.chkBangkok.Name = "chkBangkok"
         Me.chkBangkok.Size = New System.Drawing.Size(185, 22)
-        Me.chkBangkok.TabIndex = 35
+        Me.chkBangkok.TabIndex = 37
         Me.chkBangkok.Text = "chkBangkok"
         Me.chkBangkok.UseVisualStyleBackColor = True
         '
         'chkShowDetail
         '
-        Me.chkShowDetail.Location = New System.Drawing.Point(8, 204)
+        Me.chkShowDetail.Location = New System.Drawing.Point(398, 204)
         Me.chkShowDetail.Name = "chkShowDetail"
         Me.chkShowDetail.Size = New System.Drawing.Size(185, 22)
-        Me.chkShowDetail.TabIndex = 36
+        Me.chkShowDetail.TabIndex = 38
         Me.chkShowDetail.Text = "chkShowDetail"
         Me.chkShowDetail.UseVisualStyleBackColor = True
         '
         'cmbTaxType
         '
-        Me.cmbTaxType.Location = New System.Drawing.Point(203, 204)
+        Me.cmbTaxType.Location = New System.Drawing.Point(593, 204)
         Me.cmbTaxType.Name = "cmbTaxType"
         Me.cmbTaxType.Size = New System.Drawing.Size(185, 22)
-        Me.cmbTaxType.TabIndex = 37
+        Me.cmbTaxType.TabIndex = 39
         '
         'dtpDateInvoice
         '
-        Me.dtpDateInvoice.Location = New System.Drawing.Point(398, 204)
+        Me.dtpDateInvoice.Location = New System.Drawing.Point(788, 204)
         Me.dtpDateInvoice.Name = "dtpDateInvoice"
         Me.dtpDateInvoice.Size = New System.Drawing.Size(185, 22)
-        Me.dtpDateInvoice.TabIndex = 38
+        Me.dtpDateInvoice.TabIndex = 40
         '
         'dtpDateReceived
         '
-        Me.dtpDateReceived.Location = New System.Drawing.Point(593, 204)
+        Me.dtpDateReceived.Location = New System.Drawing.Point(8, 232)
         Me.dtpDateReceived.Name = "dtpDateReceived"
         Me.dtpDateReceived.Size = New System.Drawing.Size(185, 22)
-        Me.dtpDateReceived.TabIndex = 39
+        Me.dtpDateReceived.TabIndex = 41
+        '
+        'txtReceiveValue
+        '
+        Me.txtReceiveValue.Location = New System.Drawing.Point(203, 232)
+        Me.txtReceiveValue.Name = "txtReceiveValue"
+        Me.txtReceiveValue.Size = New System.Drawing.Size(185, 22)
+        Me.txtReceiveValue.TabIndex = 42
+        '
+        'CurrencyTextBoxX10
+        '
+        Me.CurrencyTextBoxX10.Location = New System.Drawing.Point(398, 232)
+        Me.CurrencyTextBoxX10.Name = "CurrencyTextBoxX10"
+        Me.CurrencyTextBoxX10.Size = New System.Drawing.Size(185, 22)
+        Me.CurrencyTextBoxX10.TabIndex = 43
         '
         'txtRec
         '
-        Me.txtRec.Location = New System.Drawing.Point(788, 204)
+        Me.txtRec.Location = New System.Drawing.Point(593, 232)
         Me.txtRec.Name = "txtRec"
         Me.txtRec.Size = New System.Drawing.Size(185, 22)
-        Me.txtRec.TabIndex = 40
+        Me.txtRec.TabIndex = 44
         '
         'txtDetail
         '
-        Me.txtDetail.Location = New System.Drawing.Point(8, 232)
+        Me.txtDetail.Location = New System.Drawing.Point(788, 232)
         Me.txtDetail.Name = "txtDetail"
         Me.txtDetail.Size = New System.Drawing.Size(185, 22)
-        Me.txtDetail.TabIndex = 41
+        Me.txtDetail.TabIndex = 45
         '
         'txtReceivedEntry
         '
-        Me.txtReceivedEntry.Location = New System.Drawing.Point(203, 232)
+        Me.txtReceivedEntry.Location = New System.Drawing.Point(8, 260)
         Me.txtReceivedEntry.Name = "txtReceivedEntry"
         Me.txtReceivedEntry.Size = New System.Drawing.Size(185, 22)
-        Me.txtReceivedEntry.TabIndex = 42
+        Me.txtReceivedEntry.TabIndex = 46
         '
         'txtSellerContact
         '
-        Me.txtSellerContact.Location = New System.Drawing.Point(398, 232)
+        Me.txtSellerContact.Location = New System.Drawing.Point(203, 260)
         Me.txtSellerContact.Name = "txtSellerContact"
         Me.txtSellerContact.Size = New System.Drawing.Size(185, 22)
-        Me.txtSellerContact.TabIndex = 43
+        Me.txtSellerContact.TabIndex = 47
         '
         'txtReceivedRate
         '
-        Me.txtReceivedRate.Location = New System.Drawing.Point(593, 232)
+        Me.txtReceivedRate.Location = New System.Drawing.Point(398, 260)
         Me.txtReceivedRate.Name = "txtReceivedRate"
         Me.txtReceivedRate.Size = New System.Drawing.Size(185, 22)
-        Me.txtReceivedRate.TabIndex = 44
+        Me.txtReceivedRate.TabIndex = 48
         '
         'txtTotalQty
         '
-        Me.txtTotalQty.Location = New System.Drawing.Point(788, 232)
+        Me.txtTotalQty.Location = New System.Drawing.Point(593, 260)
         Me.txtTotalQty.Name = "txtTotalQty"
         Me.txtTotalQty.Size = New System.Drawing.Size(185, 22)
-        Me.txtTotalQty.TabIndex = 45
+        Me.txtTotalQty.TabIndex = 49
         '
         'CurrencyTextBoxX7
         '
-        Me.CurrencyTextBoxX7.Location = New System.Drawing.Point(8, 260)
+        Me.CurrencyTextBoxX7.Location = New System.Drawing.Point(788, 260)
         Me.CurrencyTextBoxX7.Name = "CurrencyTextBoxX7"
         Me.CurrencyTextBoxX7.Size = New System.Drawing.Size(185, 22)
-        Me.CurrencyTextBoxX7.TabIndex = 46
+        Me.CurrencyTextBoxX7.TabIndex = 50
         '
         'CurrencyTextBoxX24
         '
-        Me.CurrencyTextBoxX24.Location = New System.Drawing.Point(203, 260)
+        Me.CurrencyTextBoxX24.Location = New System.Drawing.Point(8, 288)
         Me.CurrencyTextBoxX24.Name = "CurrencyTextBoxX24"
         Me.CurrencyTextBoxX24.Size = New System.Drawing.Size(185, 22)
-        Me.CurrencyTextBoxX24.TabIndex = 47
+        Me.CurrencyTextBoxX24.TabIndex = 51
         '
         'CurrencyTextBoxX26
         '
-        Me.CurrencyTextBoxX26.Location = New System.Drawing.Point(398, 260)
+        Me.CurrencyTextBoxX26.Location = New System.Drawing.Point(203, 288)
         Me.CurrencyTextBoxX26.Name = "CurrencyTextBoxX26"
         Me.CurrencyTextBoxX26.Size = New System.Drawing.Size(185, 22)
-        Me.CurrencyTextBoxX26.TabIndex = 48
+        Me.CurrencyTextBoxX26.TabIndex = 52
         '
         'CurrencyTextBoxX28
         '
-        Me.CurrencyTextBoxX28.Location = New System.Drawing.Point(593, 260)
+        Me.CurrencyTextBoxX28.Location = New System.Drawing.Point(398, 288)
         Me.CurrencyTextBoxX28.Name = "CurrencyTextBoxX28"
         Me.CurrencyTextBoxX28.Size = New System.Drawing.Size(185, 22)
-        Me.CurrencyTextBoxX28.TabIndex = 49
+        Me.CurrencyTextBoxX28.TabIndex = 53
         '
         'CurrencyTextBoxX30
         '
-        Me.CurrencyTextBoxX30.Location = New System.Drawing.Point(788, 260)
+        Me.CurrencyTextBoxX30.Location = New System.Drawing.Point(593, 288)
         Me.CurrencyTextBoxX30.Name = "CurrencyTextBoxX30"
         Me.CurrencyTextBoxX30.Size = New System.Drawing.Size(185, 22)
-        Me.CurrencyTextBoxX30.TabIndex = 50
+        Me.CurrencyTextBoxX30.TabIndex = 54
         '
         'CurrencyTextBoxX32
         '
-        Me.CurrencyTextBoxX32.Location = New System.Drawing.Point(8, 288)
+        Me.CurrencyTextBoxX32.Location = New System.Drawing.Point(788, 288)
         Me.CurrencyTextBoxX32.Name = "CurrencyTextBoxX32"
         Me.CurrencyTextBoxX32.Size = New System.Drawing.Size(185, 22)
-        Me.CurrencyTextBoxX32.TabIndex = 51
+        Me.CurrencyTextBoxX32.TabIndex = 55
         '
         'grdItemTxtProName
         '
-        Me.grdItemTxtProName.Location = New System.Drawing.Point(203, 288)
+        Me.grdItemTxtProName.Location = New System.Drawing.Point(8, 316)
         Me.grdItemTxtProName.Name = "grdItemTxtProName"
         Me.grdItemTxtProName.Size = New System.Drawing.Size(185, 22)
-        Me.grdItemTxtProName.TabIndex = 52
+        Me.grdItemTxtProName.TabIndex = 56
         '
         'grdItemTxtPrice
         '
-        Me.grdItemTxtPrice.Location = New System.Drawing.Point(398, 288)
+        Me.grdItemTxtPrice.Location = New System.Drawing.Point(203, 316)
         Me.grdItemTxtPrice.Name = "grdItemTxtPrice"
         Me.grdItemTxtPrice.Size = New System.Drawing.Size(185, 22)
-        Me.grdItemTxtPrice.TabIndex = 53
+        Me.grdItemTxtPrice.TabIndex = 57
+        '
+        'LabelX161
+        '
+        Me.LabelX161.Location = New System.Drawing.Point(398, 316)
+        Me.LabelX161.Name = "LabelX161"
+        Me.LabelX161.Size = New System.Drawing.Size(185, 22)
+        Me.LabelX161.TabIndex = 58
+        Me.LabelX161.Text = "LabelX161"
         '
         'lblSaved
         '
-        Me.lblSaved.Location = New System.Drawing.Point(593, 288)
+        Me.lblSaved.Location = New System.Drawing.Point(593, 316)
         Me.lblSaved.Name = "lblSaved"
         Me.lblSaved.Size = New System.Drawing.Size(185, 22)
-        Me.lblSaved.TabIndex = 54
+        Me.lblSaved.TabIndex = 59
         Me.lblSaved.Text = "lblSaved"
         '
         'lblNotSaved
         '
-        Me.lblNotSaved.Location = New System.Drawing.Point(788, 288)
+        Me.lblNotSaved.Location = New System.Drawing.Point(788, 316)
         Me.lblNotSaved.Name = "lblNotSaved"
         Me.lblNotSaved.Size = New System.Drawing.Size(185, 22)
-        Me.lblNotSaved.TabIndex = 55
+        Me.lblNotSaved.TabIndex = 60
         Me.lblNotSaved.Text = "lblNotSaved"
         '
         'lblStaticTaxableP
         '
-        Me.lblStaticTaxableP.Location = New System.Drawing.Point(8, 316)
+        Me.lblStaticTaxableP.Location = New System.Drawing.Point(8, 344)
         Me.lblStaticTaxableP.Name = "lblStaticTaxableP"
         Me.lblStaticTaxableP.Size = New System.Drawing.Size(185, 22)
-        Me.lblStaticTaxableP.TabIndex = 56
+        Me.lblStaticTaxableP.TabIndex = 61
         Me.lblStaticTaxableP.Text = "lblStaticTaxableP"
         '
         'grdItemLblQty
         '
-        Me.grdItemLblQty.Location = New System.Drawing.Point(203, 316)
+        Me.grdItemLblQty.Location = New System.Drawing.Point(203, 344)
         Me.grdItemLblQty.Name = "grdItemLblQty"
         Me.grdItemLblQty.Size = New System.Drawing.Size(185, 22)
-        Me.grdItemLblQty.TabIndex = 57
+        Me.grdItemLblQty.TabIndex = 62
         Me.grdItemLblQty.Text = "grdItemLblQty"
         '
         'grdItemLblProId
         '
-        Me.grdItemLblProId.Location = New System.Drawing.Point(398, 316)
+        Me.grdItemLblProId.Location = New System.Drawing.Point(398, 344)
         Me.grdItemLblProId.Name = "grdItemLblProId"
         Me.grdItemLblProId.Size = New System.Drawing.Size(185, 22)
-        Me.grdItemLblProId.TabIndex = 58
+        Me.grdItemLblProId.TabIndex = 63
         Me.grdItemLblProId.Text = "grdItemLblProId"
         '
         'chkOption
         '
-        Me.chkOption.Location = New System.Drawing.Point(593, 316)
+        Me.chkOption.Location = New System.Drawing.Point(593, 344)
         Me.chkOption.Name = "chkOption"
         Me.chkOption.Size = New System.Drawing.Size(185, 22)
-        Me.chkOption.TabIndex = 59
+        Me.chkOption.TabIndex = 64
         Me.chkOption.Text = "chkOption"
         Me.chkOption.UseVisualStyleBackColor = True
         '
         'chkMode
         '
-        Me.chkMode.Location = New System.Drawing.Point(788, 316)
+        Me.chkMode.Location = New System.Drawing.Point(788, 344)
         Me.chkMode.Name = "chkMode"
         Me.chkMode.Size = New System.Drawing.Size(185, 22)
-        Me.chkMode.TabIndex = 60
+        Me.chkMode.TabIndex = 65
         Me.chkMode.Text = "chkMode"
         Me.chkMode.UseVisualStyleBackColor = True
         '
         'chkItemNameSearch
         '
-        Me.chkItemNameSearch.Location = New System.Drawing.Point(8, 344)
+        Me.chkItemNameSearch.Location = New System.Drawing.Point(8, 372)
         Me.chkItemNameSearch.Name = "chkItemNameSearch"
         Me.chkItemNameSearch.Size = New System.Drawing.Size(185, 22)
-        Me.chkItemNameSearch.TabIndex = 61
+        Me.chkItemNameSearch.TabIndex = 66
         Me.chkItemNameSearch.Text = "chkItemNameSearch"
         Me.chkItemNameSearch.UseVisualStyleBackColor = True
         '
         'chkCoverPage
         '
-        Me.chkCoverPage.Location = New System.Drawing.Point(203, 344)
+        Me.chkCoverPage.Location = New System.Drawing.Point(203, 372)
         Me.chkCoverPage.Name = "chkCoverPage"
         Me.chkCoverPage.Size = New System.Drawing.Size(185, 22)
-        Me.chkCoverPage.TabIndex = 62
+        Me.chkCoverPage.TabIndex = 67
         Me.chkCoverPage.Text = "chkCoverPage"
         Me.chkCoverPage.UseVisualStyleBackColor = True
         '
         'chkTemplate
         '
-        Me.chkTemplate.Location = New System.Drawing.Point(398, 344)
+        Me.chkTemplate.Location = New System.Drawing.Point(398, 372)
         Me.chkTemplate.Name = "chkTemplate"
         Me.chkTemplate.Size = New System.Drawing.Size(185, 22)
-        Me.chkTemplate.TabIndex = 63
+        Me.chkTemplate.TabIndex = 68
         Me.chkTemplate.Text = "chkTemplate"
         Me.chkTemplate.UseVisualStyleBackColor = True
         '
         'chkPaper
         '
-        Me.chkPaper.Location = New System.Drawing.Point(593, 344)
+        Me.chkPaper.Location = New System.Drawing.Point(593, 372)
         Me.chkPaper.Name = "chkPaper"
         Me.chkPaper.Size = New System.Drawing.Size(185, 22)
-        Me.chkPaper.TabIndex = 64
+        Me.chkPaper.TabIndex = 69
         Me.chkPaper.Text = "chkPaper"
         Me.chkPaper.UseVisualStyleBackColor = True
         '
         'chkSelectAll
         '
-        Me.chkSelectAll.Location = New System.Drawing.Point(788, 344)
+        Me.chkSelectAll.Location = New System.Drawing.Point(788, 372)
         Me.chkSelectAll.Name = "chkSelectAll"
         Me.chkSelectAll.Size = New System.Drawing.Size(185, 22)
-        Me.chkSelectAll.TabIndex = 65
+        Me.chkSelectAll.TabIndex = 70
         Me.chkSelectAll.Text = "chkSelectAll"
         Me.chkSelectAll.UseVisualStyleBackColor = True
         '
         'chk_LockGST
         '
-        Me.chk_LockGST.Location = New System.Drawing.Point(8, 372)
+        Me.chk_LockGST.Location = New System.Drawing.Point(8, 400)
         Me.chk_LockGST.Name = "chk_LockGST"
         Me.chk_LockGST.Size = New System.Drawing.Size(185, 22)
-        Me.chk_LockGST.TabIndex = 66
+        Me.chk_LockGST.TabIndex = 71
         Me.chk_LockGST.Text = "chk_LockGST"
         Me.chk_LockGST.UseVisualStyleBackColor = True
         '
         'cboReceiveMode
         '
-        Me.cboReceiveMode.Location = New System.Drawing.Point(203, 372)
+        Me.cboReceiveMode.Location = New System.Drawing.Point(203, 400)
         Me.cboReceiveMode.Name = "cboReceiveMode"
         Me.cboReceiveMode.Size = New System.Drawing.Size(185, 22)
-        Me.cboReceiveMode.TabIndex = 67
+        Me.cboReceiveMode.TabIndex = 72
         '
         'cboCoverType
         '
-        Me.cboCoverType.Location = New System.Drawing.Point(398, 372)
+        Me.cboCoverType.Location = New System.Drawing.Point(398, 400)
         Me.cboCoverType.Name = "cboCoverType"
         Me.cboCoverType.Size = New System.Drawing.Size(185, 22)
-        Me.cboCoverType.TabIndex = 68
+        Me.cboCoverType.TabIndex = 73
         '
         'cboCoverLayout
         '
-        Me.cboCoverLayout.Location = New System.Drawing.Point(593, 372)
+        Me.cboCoverLayout.Location = New System.Drawing.Point(593, 400)
         Me.cboCoverLayout.Name = "cboCoverLayout"
         Me.cboCoverLayout.Size = New System.Drawing.Size(185, 22)
-        Me.cboCoverLayout.TabIndex = 69
+        Me.cboCoverLayout.TabIndex = 74
         '
         'cmbGodown
         '
-        Me.cmbGodown.Location = New System.Drawing.Point(788, 372)
+        Me.cmbGodown.Location = New System.Drawing.Point(788, 400)
         Me.cmbGodown.Name = "cmbGodown"
         Me.cmbGodown.Size = New System.Drawing.Size(185, 22)
-        Me.cmbGodown.TabIndex = 70
+        Me.cmbGodown.TabIndex = 75
         '
         'ctlProgress
         '
-        Me.ctlProgress.Location = New System.Drawing.Point(8, 400)
+        Me.ctlProgress.Location = New System.Drawing.Point(8, 428)
         Me.ctlProgress.Name = "ctlProgress"
         Me.ctlProgress.Size = New System.Drawing.Size(185, 22)
-        Me.ctlProgress.TabIndex = 71
+        Me.ctlProgress.TabIndex = 76
         '
         'lblStatus
         '
         Me.lblStatus.Controls.Add(Me.pnlSaved)
         Me.lblStatus.Controls.Add(Me.pnlNotSaved)
-        Me.lblStatus.Location = New System.Drawing.Point(8, 436)
+        Me.lblStatus.Location = New System.Drawing.Point(8, 464)
         Me.lblStatus.Name = "lblStatus"
         Me.lblStatus.SelectedTabIndex = 0
         Me.lblStatus.Size = New System.Drawing.Size(380, 60)
@@ -911,10 +960,10 @@ Partial Class frmReceivedDetail
         'dgvData
         '
         Me.dgvData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colQty, Me.colPricePerItem, Me.colDiscountPercent, Me.colDiscountAmount, Me.colPriceAftDiscount})
-        Me.dgvData.Location = New System.Drawing.Point(8, 504)
+        Me.dgvData.Location = New System.Drawing.Point(8, 532)
         Me.dgvData.Name = "dgvData"
         Me.dgvData.Size = New System.Drawing.Size(960, 220)
-        Me.dgvData.TabIndex = 72
+        Me.dgvData.TabIndex = 77
         '
         'colQty
         '
@@ -943,11 +992,11 @@ Partial Class frmReceivedDetail
         '
         'grdItem
         '
-        Me.grdItem.Location = New System.Drawing.Point(8, 732)
+        Me.grdItem.Location = New System.Drawing.Point(8, 760)
         Me.grdItem.MainView = Me.grvItem
         Me.grdItem.Name = "grdItem"
         Me.grdItem.Size = New System.Drawing.Size(960, 160)
-        Me.grdItem.TabIndex = 73
+        Me.grdItem.TabIndex = 78
         Me.grdItem.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grvItem})
         '
         'grvItem
