@@ -137,12 +137,12 @@ Partial Public Class arReceiptA4
                         Me.lblChequeNo.Visible = ResourceReader.ReadInt32(181920) <> 0
                 End Select
                 Me.txtPayableAccount.Text = .txtAccountNo.Text
-                If RecordStore.Defaults.ShowLogo Then
-                    If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName) Then
+                If RecordStore.Product.ShowLogo Then
+                    If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                         ' Loads only when the logo option is on and the file exists under the
                         ' folder prefix. Image.FromFile keeps the file open while the image is in
                         ' use.
-                        Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName)
+                        Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                         Me.picLogo.Visible = ResourceReader.ReadInt32(181924) <> 0
                     Else
                         Me.picLogo.Visible = ResourceReader.ReadInt32(181928) <> 0
@@ -152,7 +152,7 @@ Partial Public Class arReceiptA4
                 End If
                 ' The first print date needs both the company setting and the screen check box.
                 ' The second label below needs only the check box.
-                If RecordStore.Defaults.ShowPrintDate Then
+                If RecordStore.Product.ShowPrintDate Then
                     If frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
                         Me.lblPrintDate.Text = Format(frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                         Me.lblPrintDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(181936))
@@ -166,8 +166,8 @@ Partial Public Class arReceiptA4
         End If
         ' Runs for loaded and blank receipts alike, so company name, title and footer always
         ' print.
-        If (RecordStore.Defaults.CompanyName = "") = False Then
-            Me.lblCompanyName.Text = "" & RecordStore.Defaults.CompanyName
+        If (RecordStore.Product.CompanyName = "") = False Then
+            Me.lblCompanyName.Text = "" & RecordStore.Product.CompanyName
         Else
             Me.lblCompanyName.Text = StringTable2.GetString(303848)
         End If
@@ -179,10 +179,10 @@ Partial Public Class arReceiptA4
             Me.lblReceiptTitle.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End If
         ' Falls back to the default footer when the company footer is empty.
-        If (RecordStore.Defaults.FooterText = "") = False Then
-            Me.txtFooterNote.Text = "" & Trim(RecordStore.Defaults.FooterText)
+        If (RecordStore.Product.FooterText = "") = False Then
+            Me.txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)
         Else
-            Me.txtFooterNote.Text = "" & Trim(RecordStore.Defaults.DefaultFooterText)
+            Me.txtFooterNote.Text = "" & Trim(RecordStore.Product.DefaultFooterText)
         End If
     End Sub
 

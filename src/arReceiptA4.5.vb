@@ -116,7 +116,7 @@ Partial Public Class arReceiptA4
         phoneLine = String.Empty
         ' The two layouts share the same three-branch shape, which adds both Phone and Mobile,
         ' only Phone, or only Mobile. They differ only in the label strings they use.
-        If If(RecordStore.Product.ArabicLayout, 1, 0) = ResourceReader.ReadInt32(182140) Then
+        If If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(182140) Then
             If (If(SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(182144) <> 0) = ResourceReader.ReadInt32(182148), 1, 0) = ResourceReader.ReadInt32(182152)) And (If(SlotHolder106.Apply(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(182156) <> 0) = ResourceReader.ReadInt32(182160), 1, 0) = ResourceReader.ReadInt32(182164)) Then
                 phoneLine = SharedHolder138.Apply(StringTable2.GetString(295710), RecordStore.Product.Phone, StringTable2.GetString(295725), RecordStore.Product.Mobile)
             ElseIf (If(SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(182168) <> 0) = ResourceReader.ReadInt32(182172), 1, 0) = ResourceReader.ReadInt32(182176)) And (SlotHolder106.Apply(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(182180) <> 0) = ResourceReader.ReadInt32(182184)) Then
@@ -147,7 +147,7 @@ Partial Public Class arReceiptA4
 
         ' In the Arabic layout, the City check chooses between two separator sets for street, area
         ' and city. The non-Arabic layout uses a single separator between all address parts.
-        If If(RecordStore.Product.ArabicLayout, 1, 0) = ResourceReader.ReadInt32(182336) Then
+        If If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(182336) Then
             If SlotHolder106.Apply(SelfHolder042.Apply(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(182340) <> 0) = ResourceReader.ReadInt32(182344) Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(182348))
                 parts(ResourceReader.ReadInt32(182352)) = ""

@@ -4,7 +4,11 @@ Partial Public Class arReceiptA4
     Private WithEvents DetailSection As DataDynamics.ActiveReports.Detail
     Private WithEvents PageFooterSection As DataDynamics.ActiveReports.PageFooter
 
+    Friend WithEvents chkBank As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents chkCredit As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents lblCheckNumber As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblChequeNo As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCompanyName As DataDynamics.ActiveReports.Label
     Friend WithEvents lblDueDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblInvDate As DataDynamics.ActiveReports.Label
@@ -22,6 +26,8 @@ Partial Public Class arReceiptA4
     Friend WithEvents txtBalance As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtBankName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCheckNumber As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtChequeDate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtChequeNo As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtClient As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCompanyNote As DataDynamics.ActiveReports.TextBox
@@ -134,6 +140,10 @@ Partial Public Class arReceiptA4
         Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
         Me.chkCash = New DataDynamics.ActiveReports.CheckBox()
         Me.chkCheque = New DataDynamics.ActiveReports.CheckBox()
+        Me.chkBank = New DataDynamics.ActiveReports.CheckBox()
+        Me.chkCredit = New DataDynamics.ActiveReports.CheckBox()
+        Me.lblChequeDate = New DataDynamics.ActiveReports.Label()
+        Me.lblChequeNo = New DataDynamics.ActiveReports.Label()
         Me.lblCompanyName = New DataDynamics.ActiveReports.Label()
         Me.lblPrintDate = New DataDynamics.ActiveReports.Label()
         Me.lblPrintDate2 = New DataDynamics.ActiveReports.Label()
@@ -143,6 +153,8 @@ Partial Public Class arReceiptA4
         Me.txtAdvance = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmountInWords = New DataDynamics.ActiveReports.TextBox()
         Me.txtBalance = New DataDynamics.ActiveReports.TextBox()
+        Me.txtChequeDate = New DataDynamics.ActiveReports.TextBox()
+        Me.txtChequeNo = New DataDynamics.ActiveReports.TextBox()
         Me.txtFooterNote = New DataDynamics.ActiveReports.TextBox()
         Me.txtNarration = New DataDynamics.ActiveReports.TextBox()
         Me.txtNetAmount = New DataDynamics.ActiveReports.TextBox()
@@ -435,8 +447,8 @@ Partial Public Class arReceiptA4
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.chkCash, Me.chkCheque, Me.lblCompanyName, Me.lblPrintDate, Me.lblPrintDate2, Me.lblReceiptTitle, Me.lblVatPercent, Me.picLogo, Me.txtAdvance, Me.txtAmountInWords, Me.txtBalance, Me.txtFooterNote, Me.txtNarration, Me.txtNetAmount, Me.txtPayableAccount, Me.txtReceiptId, Me.txtTotalAmount, Me.txtVatAmount})
-        Me.PageFooter1.Height = 1.59!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.chkCash, Me.chkCheque, Me.chkBank, Me.chkCredit, Me.lblChequeDate, Me.lblChequeNo, Me.lblCompanyName, Me.lblPrintDate, Me.lblPrintDate2, Me.lblReceiptTitle, Me.lblVatPercent, Me.picLogo, Me.txtAdvance, Me.txtAmountInWords, Me.txtBalance, Me.txtChequeDate, Me.txtChequeNo, Me.txtFooterNote, Me.txtNarration, Me.txtNetAmount, Me.txtPayableAccount, Me.txtReceiptId, Me.txtTotalAmount, Me.txtVatAmount})
+        Me.PageFooter1.Height = 2.03!
         Me.PageFooter1.Name = "PageFooter1"
         Me.txtDiscount.Name = "txtDiscount"
         Me.txtDiscount.Left = 0.00!
@@ -453,84 +465,114 @@ Partial Public Class arReceiptA4
         Me.chkCheque.Top = 0.00!
         Me.chkCheque.Width = 2.40!
         Me.chkCheque.Height = 0.2!
+        Me.chkBank.Name = "chkBank"
+        Me.chkBank.Left = 0.00!
+        Me.chkBank.Top = 0.22!
+        Me.chkBank.Width = 2.40!
+        Me.chkBank.Height = 0.2!
+        Me.chkCredit.Name = "chkCredit"
+        Me.chkCredit.Left = 2.50!
+        Me.chkCredit.Top = 0.22!
+        Me.chkCredit.Width = 2.40!
+        Me.chkCredit.Height = 0.2!
+        Me.lblChequeDate.Name = "lblChequeDate"
+        Me.lblChequeDate.Left = 5.00!
+        Me.lblChequeDate.Top = 0.22!
+        Me.lblChequeDate.Width = 2.40!
+        Me.lblChequeDate.Height = 0.2!
+        Me.lblChequeNo.Name = "lblChequeNo"
+        Me.lblChequeNo.Left = 0.00!
+        Me.lblChequeNo.Top = 0.44!
+        Me.lblChequeNo.Width = 2.40!
+        Me.lblChequeNo.Height = 0.2!
         Me.lblCompanyName.Name = "lblCompanyName"
-        Me.lblCompanyName.Left = 0.00!
-        Me.lblCompanyName.Top = 0.22!
+        Me.lblCompanyName.Left = 2.50!
+        Me.lblCompanyName.Top = 0.44!
         Me.lblCompanyName.Width = 2.40!
         Me.lblCompanyName.Height = 0.2!
         Me.lblPrintDate.Name = "lblPrintDate"
-        Me.lblPrintDate.Left = 2.50!
-        Me.lblPrintDate.Top = 0.22!
+        Me.lblPrintDate.Left = 5.00!
+        Me.lblPrintDate.Top = 0.44!
         Me.lblPrintDate.Width = 2.40!
         Me.lblPrintDate.Height = 0.2!
         Me.lblPrintDate2.Name = "lblPrintDate2"
-        Me.lblPrintDate2.Left = 5.00!
-        Me.lblPrintDate2.Top = 0.22!
+        Me.lblPrintDate2.Left = 0.00!
+        Me.lblPrintDate2.Top = 0.66!
         Me.lblPrintDate2.Width = 2.40!
         Me.lblPrintDate2.Height = 0.2!
         Me.lblReceiptTitle.Name = "lblReceiptTitle"
-        Me.lblReceiptTitle.Left = 0.00!
-        Me.lblReceiptTitle.Top = 0.44!
+        Me.lblReceiptTitle.Left = 2.50!
+        Me.lblReceiptTitle.Top = 0.66!
         Me.lblReceiptTitle.Width = 2.40!
         Me.lblReceiptTitle.Height = 0.2!
         Me.lblVatPercent.Name = "lblVatPercent"
-        Me.lblVatPercent.Left = 2.50!
-        Me.lblVatPercent.Top = 0.44!
+        Me.lblVatPercent.Left = 5.00!
+        Me.lblVatPercent.Top = 0.66!
         Me.lblVatPercent.Width = 2.40!
         Me.lblVatPercent.Height = 0.2!
         Me.picLogo.Name = "picLogo"
-        Me.picLogo.Left = 5.00!
-        Me.picLogo.Top = 0.44!
+        Me.picLogo.Left = 0.00!
+        Me.picLogo.Top = 0.88!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.txtAdvance.Name = "txtAdvance"
-        Me.txtAdvance.Left = 0.00!
-        Me.txtAdvance.Top = 0.66!
+        Me.txtAdvance.Left = 2.50!
+        Me.txtAdvance.Top = 0.88!
         Me.txtAdvance.Width = 2.40!
         Me.txtAdvance.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 2.50!
-        Me.txtAmountInWords.Top = 0.66!
+        Me.txtAmountInWords.Left = 5.00!
+        Me.txtAmountInWords.Top = 0.88!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
         Me.txtBalance.Name = "txtBalance"
-        Me.txtBalance.Left = 5.00!
-        Me.txtBalance.Top = 0.66!
+        Me.txtBalance.Left = 0.00!
+        Me.txtBalance.Top = 1.10!
         Me.txtBalance.Width = 2.40!
         Me.txtBalance.Height = 0.2!
+        Me.txtChequeDate.Name = "txtChequeDate"
+        Me.txtChequeDate.Left = 2.50!
+        Me.txtChequeDate.Top = 1.10!
+        Me.txtChequeDate.Width = 2.40!
+        Me.txtChequeDate.Height = 0.2!
+        Me.txtChequeNo.Name = "txtChequeNo"
+        Me.txtChequeNo.Left = 5.00!
+        Me.txtChequeNo.Top = 1.10!
+        Me.txtChequeNo.Width = 2.40!
+        Me.txtChequeNo.Height = 0.2!
         Me.txtFooterNote.Name = "txtFooterNote"
         Me.txtFooterNote.Left = 0.00!
-        Me.txtFooterNote.Top = 0.88!
+        Me.txtFooterNote.Top = 1.32!
         Me.txtFooterNote.Width = 2.40!
         Me.txtFooterNote.Height = 0.2!
         Me.txtNarration.Name = "txtNarration"
         Me.txtNarration.Left = 2.50!
-        Me.txtNarration.Top = 0.88!
+        Me.txtNarration.Top = 1.32!
         Me.txtNarration.Width = 2.40!
         Me.txtNarration.Height = 0.2!
         Me.txtNetAmount.Name = "txtNetAmount"
         Me.txtNetAmount.Left = 5.00!
-        Me.txtNetAmount.Top = 0.88!
+        Me.txtNetAmount.Top = 1.32!
         Me.txtNetAmount.Width = 2.40!
         Me.txtNetAmount.Height = 0.2!
         Me.txtPayableAccount.Name = "txtPayableAccount"
         Me.txtPayableAccount.Left = 0.00!
-        Me.txtPayableAccount.Top = 1.10!
+        Me.txtPayableAccount.Top = 1.54!
         Me.txtPayableAccount.Width = 2.40!
         Me.txtPayableAccount.Height = 0.2!
         Me.txtReceiptId.Name = "txtReceiptId"
         Me.txtReceiptId.Left = 2.50!
-        Me.txtReceiptId.Top = 1.10!
+        Me.txtReceiptId.Top = 1.54!
         Me.txtReceiptId.Width = 2.40!
         Me.txtReceiptId.Height = 0.2!
         Me.txtTotalAmount.Name = "txtTotalAmount"
         Me.txtTotalAmount.Left = 5.00!
-        Me.txtTotalAmount.Top = 1.10!
+        Me.txtTotalAmount.Top = 1.54!
         Me.txtTotalAmount.Width = 2.40!
         Me.txtTotalAmount.Height = 0.2!
         Me.txtVatAmount.Name = "txtVatAmount"
         Me.txtVatAmount.Left = 0.00!
-        Me.txtVatAmount.Top = 1.32!
+        Me.txtVatAmount.Top = 1.76!
         Me.txtVatAmount.Width = 2.40!
         Me.txtVatAmount.Height = 0.2!
         Me.Sections.Add(Me.HeaderSection)

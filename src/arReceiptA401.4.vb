@@ -103,12 +103,12 @@ Partial Public Class arReceiptA401
                     Call ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, "")
                 End If
 
-                ' The logo path is DatabaseModule.MessageText joined with Defaults.LogoPath.
+                ' The logo path is DatabaseModule.MessageText joined with Product.LogoFile.
                 ' The image loads only when the check on that path passes; each of the three
                 ' outcomes sets visibility from its own flag.
-                If Defaults.ShowLogo Then
-                    If SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, Defaults.LogoPath)) Then
-                        Call InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, Defaults.LogoPath)))
+                If Product.ShowLogo Then
+                    If SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, Product.LogoFile)) Then
+                        Call InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, Product.LogoFile)))
                         Call Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(185748) <> 0)
                     Else
                         Call Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(185752) <> 0)
@@ -117,10 +117,10 @@ Partial Public Class arReceiptA401
                     Call Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(185756) <> 0)
                 End If
 
-                ' Same pattern as the logo, using Defaults.StampPath.
-                If Defaults.ShowStamp Then
-                    If SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, Defaults.StampPath)) Then
-                        Call InstanceHolder113.Invoke(Me.picStamp, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, Defaults.StampPath)))
+                ' Same pattern as the logo, using Product.StampFile.
+                If Product.ShowStamp Then
+                    If SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, Product.StampFile)) Then
+                        Call InstanceHolder113.Invoke(Me.picStamp, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, Product.StampFile)))
                         Call Holder009.Invoke(Me.picStamp, ResourceReader.ReadInt32(185760) <> 0)
                     Else
                         Call Holder009.Invoke(Me.picStamp, ResourceReader.ReadInt32(185764) <> 0)
@@ -129,24 +129,24 @@ Partial Public Class arReceiptA401
                     Call Holder009.Invoke(Me.picStamp, ResourceReader.ReadInt32(185768) <> 0)
                 End If
 
-                If Defaults.ShowHeaderNote Then
+                If Product.ShowHeaderNote Then
                     ' The header note is set only when this test on its text passes. If the
                     ' test fails, lblHeaderNote keeps whatever text and font it already had.
-                    If If(SlotHolder106.Execute(SelfHolder042.Execute(Defaults.HeaderNote), "", ResourceReader.ReadInt32(185772) <> 0) = ResourceReader.ReadInt32(185776), 1, 0) = ResourceReader.ReadInt32(185780) Then
-                        Call TextSetter.Invoke(Me.lblHeaderNote, InstanceHolder095.Execute(StringTable2.GetString(303845), Defaults.HeaderNote, StringTable2.GetString(24774)))
+                    If If(SlotHolder106.Execute(SelfHolder042.Execute(Product.HeaderNote), "", ResourceReader.ReadInt32(185772) <> 0) = ResourceReader.ReadInt32(185776), 1, 0) = ResourceReader.ReadInt32(185780) Then
+                        Call TextSetter.Invoke(Me.lblHeaderNote, InstanceHolder095.Execute(StringTable2.GetString(303845), Product.HeaderNote, StringTable2.GetString(24774)))
                         Call Holder0452.Invoke(Me.lblHeaderNote, SharedHolder015.Execute(StringTable2.GetString(295511), ResourceReader.ReadSingle(185784)))
                     End If
                 End If
 
-                If Defaults.ShowFooterNote Then
+                If Product.ShowFooterNote Then
                     ' Unlike the header note, the footer note is set without any test on its
                     ' text.
-                    Call TextSetter.Invoke(Me.lblFooterNote, InstanceHolder095.Execute(StringTable2.GetString(303845), Defaults.FooterNote, StringTable2.GetString(24774)))
+                    Call TextSetter.Invoke(Me.lblFooterNote, InstanceHolder095.Execute(StringTable2.GetString(303845), Product.FooterText, StringTable2.GetString(24774)))
                     Call Holder0452.Invoke(Me.lblFooterNote, SharedHolder015.Execute(StringTable2.GetString(295511), ResourceReader.ReadSingle(185788)))
                 End If
 
-                If Defaults.ShowVatLine Then
-                    ' The VAT line needs both Defaults.ShowVatLine and the screen's VAT
+                If Product.ShowTaxId Then
+                    ' The VAT line needs both Product.ShowTaxId and the screen's VAT
                     ' checkbox. lblVatNumber below depends only on the checkbox, with the same
                     ' text and its own font size.
                     If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowTaxId) Then
@@ -163,7 +163,7 @@ Partial Public Class arReceiptA401
         End If
 
         ' This and everything below run on both paths of the document-id check.
-        Call TextSetter.Invoke(Me.lblCompanyName, DayHolder.Execute("", Defaults.CompanyName))
+        Call TextSetter.Invoke(Me.lblCompanyName, DayHolder.Execute("", Product.CompanyName))
 
         Dim documentType As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
         ' The document type only picks the text placed around the document number; the number
@@ -176,14 +176,14 @@ Partial Public Class arReceiptA401
 
         ' This overwrites the blank set in the first branch, so notes print even when the
         ' amount fields were cleared.
-        Call ProtectedSelfHolder040.Invoke(Me.txtNotes, DayHolder.Execute("", SelfHolder042.Execute(Defaults.Notes)))
+        Call ProtectedSelfHolder040.Invoke(Me.txtNotes, DayHolder.Execute("", SelfHolder042.Execute(Product.Notes)))
 
-        ' The footer uses Defaults.AlternateNotes when the test on it passes, and falls back
-        ' to Defaults.Notes otherwise.
-        If If(SlotHolder106.Execute(Defaults.AlternateNotes, "", ResourceReader.ReadInt32(185804) <> 0) = ResourceReader.ReadInt32(185808), 1, 0) = ResourceReader.ReadInt32(185812) Then
-            Call ProtectedSelfHolder040.Invoke(Me.txtFooterText, DayHolder.Execute("", SelfHolder042.Execute(Defaults.AlternateNotes)))
+        ' The footer uses Product.AlternateNotes when the test on it passes, and falls back
+        ' to Product.Notes otherwise.
+        If If(SlotHolder106.Execute(Product.AlternateNotes, "", ResourceReader.ReadInt32(185804) <> 0) = ResourceReader.ReadInt32(185808), 1, 0) = ResourceReader.ReadInt32(185812) Then
+            Call ProtectedSelfHolder040.Invoke(Me.txtFooterText, DayHolder.Execute("", SelfHolder042.Execute(Product.AlternateNotes)))
         Else
-            Call ProtectedSelfHolder040.Invoke(Me.txtFooterText, DayHolder.Execute("", SelfHolder042.Execute(Defaults.Notes)))
+            Call ProtectedSelfHolder040.Invoke(Me.txtFooterText, DayHolder.Execute("", SelfHolder042.Execute(Product.Notes)))
         End If
     End Sub
 End Class

@@ -106,12 +106,12 @@ Partial Public Class arReceiptA401
         ' four company text boxes are left as designed. Every other path uses either the second
         ' path or LogoImageHolder.LogoImage, and then resizes the company boxes with values read
         ' from resources.
-        flag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
+        flag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim check As Boolean
         If flag Then
             check = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If check Then
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(185876) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -150,13 +150,13 @@ Partial Public Class arReceiptA401
         ' the name, a separator, the branch and a closing string. The array size and every index
         ' are read from resources. The size must cover the highest index, or the assignment throws
         ' IndexOutOfRangeException.
-        check = If(SlotHolder106.Apply(RecordStore.Product.CompanyBranch, "", ResourceReader.ReadInt32(185928) <> 0) = ResourceReader.ReadInt32(185932), 1, 0) = ResourceReader.ReadInt32(185936)
+        check = If(SlotHolder106.Apply(RecordStore.Product.Branch, "", ResourceReader.ReadInt32(185928) <> 0) = ResourceReader.ReadInt32(185932), 1, 0) = ResourceReader.ReadInt32(185936)
         If check Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(185940))
             parts(ResourceReader.ReadInt32(185944)) = ""
             parts(ResourceReader.ReadInt32(185948)) = SelfHolder042.Apply(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(185952)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(185956)) = RecordStore.Product.CompanyBranch
+            parts(ResourceReader.ReadInt32(185956)) = RecordStore.Product.Branch
             parts(ResourceReader.ReadInt32(185960)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Apply(parts))
         Else
@@ -170,7 +170,7 @@ Partial Public Class arReceiptA401
         poText = String.Empty
         ' The alternate format and the standard one build the same PO/job combinations, but each
         ' uses its own set of label strings.
-        check = If(RecordStore.Product.UseAlternateFormat, 1, 0) = ResourceReader.ReadInt32(185964)
+        check = If(RecordStore.Product.FormatoAlternativo, 1, 0) = ResourceReader.ReadInt32(185964)
         If check Then
             flag = (If(SlotHolder106.Apply(RecordStore.Product.PONumber, "", ResourceReader.ReadInt32(185968) <> 0) = ResourceReader.ReadInt32(185972), 1, 0) = ResourceReader.ReadInt32(185976)) And (If(SlotHolder106.Apply(RecordStore.Product.JobNumber, "", ResourceReader.ReadInt32(185980) <> 0) = ResourceReader.ReadInt32(185984), 1, 0) = ResourceReader.ReadInt32(185988))
             If flag Then
@@ -220,13 +220,13 @@ Partial Public Class arReceiptA401
         ' There are three address layouts. The alternate format uses one of two, chosen by
         ' comparing City with a fixed string, and they differ only in the separator strings. The
         ' standard format uses its own separators. All three put poText in the final slot.
-        check = If(RecordStore.Product.UseAlternateFormat, 1, 0) = ResourceReader.ReadInt32(186160)
+        check = If(RecordStore.Product.FormatoAlternativo, 1, 0) = ResourceReader.ReadInt32(186160)
         If check Then
             flag = SlotHolder106.Apply(SelfHolder042.Apply(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(186164) <> 0) = ResourceReader.ReadInt32(186168)
             If flag Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(186172))
                 parts(ResourceReader.ReadInt32(186176)) = ""
-                parts(ResourceReader.ReadInt32(186180)) = RecordStore.Product.AddressLine1
+                parts(ResourceReader.ReadInt32(186180)) = RecordStore.Product.Street
                 parts(ResourceReader.ReadInt32(186184)) = StringTable2.GetString(69591)
                 parts(ResourceReader.ReadInt32(186188)) = SelfHolder042.Apply(RecordStore.Product.AddressLine2)
                 parts(ResourceReader.ReadInt32(186192)) = StringTable2.GetString(69588)
@@ -239,7 +239,7 @@ Partial Public Class arReceiptA401
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(186216))
                 parts(ResourceReader.ReadInt32(186220)) = ""
-                parts(ResourceReader.ReadInt32(186224)) = SelfHolder042.Apply(RecordStore.Product.AddressLine1)
+                parts(ResourceReader.ReadInt32(186224)) = SelfHolder042.Apply(RecordStore.Product.Street)
                 parts(ResourceReader.ReadInt32(186228)) = StringTable2.GetString(69574)
                 parts(ResourceReader.ReadInt32(186232)) = SelfHolder042.Apply(RecordStore.Product.AddressLine2)
                 parts(ResourceReader.ReadInt32(186236)) = StringTable2.GetString(69581)
@@ -253,7 +253,7 @@ Partial Public Class arReceiptA401
         Else
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(186260))
             parts(ResourceReader.ReadInt32(186264)) = ""
-            parts(ResourceReader.ReadInt32(186268)) = RecordStore.Product.AddressLine1
+            parts(ResourceReader.ReadInt32(186268)) = RecordStore.Product.Street
             parts(ResourceReader.ReadInt32(186272)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(186276)) = SelfHolder042.Apply(RecordStore.Product.AddressLine2)
             parts(ResourceReader.ReadInt32(186280)) = StringTable2.GetString(69588)

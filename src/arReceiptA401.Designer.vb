@@ -8,6 +8,9 @@ Partial Public Class arReceiptA401
     Private WithEvents PageFooter1 As PageFooter
 
     Friend WithEvents barcodeReceiptNumber As DataDynamics.ActiveReports.Barcode
+    Friend WithEvents chkCard As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents chkCheck As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents lblBank As DataDynamics.ActiveReports.Label
     Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCompanyName As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCustomer As DataDynamics.ActiveReports.Label
@@ -132,6 +135,9 @@ Partial Public Class arReceiptA401
         Me.chkCash = New DataDynamics.ActiveReports.CheckBox()
         Me.chkTransfer = New DataDynamics.ActiveReports.CheckBox()
         Me.txtBank = New DataDynamics.ActiveReports.TextBox()
+        Me.chkCard = New DataDynamics.ActiveReports.CheckBox()
+        Me.chkCheck = New DataDynamics.ActiveReports.CheckBox()
+        Me.lblBank = New DataDynamics.ActiveReports.Label()
         Me.lblCompanyName = New DataDynamics.ActiveReports.Label()
         Me.lblCustomer = New DataDynamics.ActiveReports.Label()
         Me.lblDocumentNumber = New DataDynamics.ActiveReports.Label()
@@ -410,8 +416,8 @@ Partial Public Class arReceiptA401
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.chkCash, Me.chkTransfer, Me.txtBank, Me.lblCompanyName, Me.lblCustomer, Me.lblDocumentNumber, Me.lblFooterNote, Me.lblHeaderNote, Me.lblReference, Me.lblVatLine, Me.lblVatNumber, Me.picLogo, Me.picStamp, Me.txtAdvance, Me.txtAmountInWords, Me.txtBalance, Me.txtDocumentId, Me.txtFooterText, Me.txtNetAmount, Me.txtNotes, Me.txtPaid, Me.txtPaymentTerms, Me.txtReference, Me.txtRemarks, Me.txtTaxWithheld, Me.txtTotal})
-        Me.PageFooter1.Height = 2.03!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.chkCash, Me.chkTransfer, Me.txtBank, Me.chkCard, Me.chkCheck, Me.lblBank, Me.lblCompanyName, Me.lblCustomer, Me.lblDocumentNumber, Me.lblFooterNote, Me.lblHeaderNote, Me.lblReference, Me.lblVatLine, Me.lblVatNumber, Me.picLogo, Me.picStamp, Me.txtAdvance, Me.txtAmountInWords, Me.txtBalance, Me.txtDocumentId, Me.txtFooterText, Me.txtNetAmount, Me.txtNotes, Me.txtPaid, Me.txtPaymentTerms, Me.txtReference, Me.txtRemarks, Me.txtTaxWithheld, Me.txtTotal})
+        Me.PageFooter1.Height = 2.25!
         Me.PageFooter1.Name = "PageFooter1"
         Me.chkCash.Name = "chkCash"
         Me.chkCash.Left = 0.00!
@@ -428,119 +434,134 @@ Partial Public Class arReceiptA401
         Me.txtBank.Top = 0.00!
         Me.txtBank.Width = 2.40!
         Me.txtBank.Height = 0.2!
+        Me.chkCard.Name = "chkCard"
+        Me.chkCard.Left = 0.00!
+        Me.chkCard.Top = 0.22!
+        Me.chkCard.Width = 2.40!
+        Me.chkCard.Height = 0.2!
+        Me.chkCheck.Name = "chkCheck"
+        Me.chkCheck.Left = 2.50!
+        Me.chkCheck.Top = 0.22!
+        Me.chkCheck.Width = 2.40!
+        Me.chkCheck.Height = 0.2!
+        Me.lblBank.Name = "lblBank"
+        Me.lblBank.Left = 5.00!
+        Me.lblBank.Top = 0.22!
+        Me.lblBank.Width = 2.40!
+        Me.lblBank.Height = 0.2!
         Me.lblCompanyName.Name = "lblCompanyName"
         Me.lblCompanyName.Left = 0.00!
-        Me.lblCompanyName.Top = 0.22!
+        Me.lblCompanyName.Top = 0.44!
         Me.lblCompanyName.Width = 2.40!
         Me.lblCompanyName.Height = 0.2!
         Me.lblCustomer.Name = "lblCustomer"
         Me.lblCustomer.Left = 2.50!
-        Me.lblCustomer.Top = 0.22!
+        Me.lblCustomer.Top = 0.44!
         Me.lblCustomer.Width = 2.40!
         Me.lblCustomer.Height = 0.2!
         Me.lblDocumentNumber.Name = "lblDocumentNumber"
         Me.lblDocumentNumber.Left = 5.00!
-        Me.lblDocumentNumber.Top = 0.22!
+        Me.lblDocumentNumber.Top = 0.44!
         Me.lblDocumentNumber.Width = 2.40!
         Me.lblDocumentNumber.Height = 0.2!
         Me.lblFooterNote.Name = "lblFooterNote"
         Me.lblFooterNote.Left = 0.00!
-        Me.lblFooterNote.Top = 0.44!
+        Me.lblFooterNote.Top = 0.66!
         Me.lblFooterNote.Width = 2.40!
         Me.lblFooterNote.Height = 0.2!
         Me.lblHeaderNote.Name = "lblHeaderNote"
         Me.lblHeaderNote.Left = 2.50!
-        Me.lblHeaderNote.Top = 0.44!
+        Me.lblHeaderNote.Top = 0.66!
         Me.lblHeaderNote.Width = 2.40!
         Me.lblHeaderNote.Height = 0.2!
         Me.lblReference.Name = "lblReference"
         Me.lblReference.Left = 5.00!
-        Me.lblReference.Top = 0.44!
+        Me.lblReference.Top = 0.66!
         Me.lblReference.Width = 2.40!
         Me.lblReference.Height = 0.2!
         Me.lblVatLine.Name = "lblVatLine"
         Me.lblVatLine.Left = 0.00!
-        Me.lblVatLine.Top = 0.66!
+        Me.lblVatLine.Top = 0.88!
         Me.lblVatLine.Width = 2.40!
         Me.lblVatLine.Height = 0.2!
         Me.lblVatNumber.Name = "lblVatNumber"
         Me.lblVatNumber.Left = 2.50!
-        Me.lblVatNumber.Top = 0.66!
+        Me.lblVatNumber.Top = 0.88!
         Me.lblVatNumber.Width = 2.40!
         Me.lblVatNumber.Height = 0.2!
         Me.picLogo.Name = "picLogo"
         Me.picLogo.Left = 5.00!
-        Me.picLogo.Top = 0.66!
+        Me.picLogo.Top = 0.88!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.picStamp.Name = "picStamp"
         Me.picStamp.Left = 0.00!
-        Me.picStamp.Top = 0.88!
+        Me.picStamp.Top = 1.10!
         Me.picStamp.Width = 2.40!
         Me.picStamp.Height = 0.2!
         Me.txtAdvance.Name = "txtAdvance"
         Me.txtAdvance.Left = 2.50!
-        Me.txtAdvance.Top = 0.88!
+        Me.txtAdvance.Top = 1.10!
         Me.txtAdvance.Width = 2.40!
         Me.txtAdvance.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
         Me.txtAmountInWords.Left = 5.00!
-        Me.txtAmountInWords.Top = 0.88!
+        Me.txtAmountInWords.Top = 1.10!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
         Me.txtBalance.Name = "txtBalance"
         Me.txtBalance.Left = 0.00!
-        Me.txtBalance.Top = 1.10!
+        Me.txtBalance.Top = 1.32!
         Me.txtBalance.Width = 2.40!
         Me.txtBalance.Height = 0.2!
         Me.txtDocumentId.Name = "txtDocumentId"
         Me.txtDocumentId.Left = 2.50!
-        Me.txtDocumentId.Top = 1.10!
+        Me.txtDocumentId.Top = 1.32!
         Me.txtDocumentId.Width = 2.40!
         Me.txtDocumentId.Height = 0.2!
         Me.txtFooterText.Name = "txtFooterText"
         Me.txtFooterText.Left = 5.00!
-        Me.txtFooterText.Top = 1.10!
+        Me.txtFooterText.Top = 1.32!
         Me.txtFooterText.Width = 2.40!
         Me.txtFooterText.Height = 0.2!
         Me.txtNetAmount.Name = "txtNetAmount"
         Me.txtNetAmount.Left = 0.00!
-        Me.txtNetAmount.Top = 1.32!
+        Me.txtNetAmount.Top = 1.54!
         Me.txtNetAmount.Width = 2.40!
         Me.txtNetAmount.Height = 0.2!
         Me.txtNotes.Name = "txtNotes"
         Me.txtNotes.Left = 2.50!
-        Me.txtNotes.Top = 1.32!
+        Me.txtNotes.Top = 1.54!
         Me.txtNotes.Width = 2.40!
         Me.txtNotes.Height = 0.2!
         Me.txtPaid.Name = "txtPaid"
         Me.txtPaid.Left = 5.00!
-        Me.txtPaid.Top = 1.32!
+        Me.txtPaid.Top = 1.54!
         Me.txtPaid.Width = 2.40!
         Me.txtPaid.Height = 0.2!
         Me.txtPaymentTerms.Name = "txtPaymentTerms"
         Me.txtPaymentTerms.Left = 0.00!
-        Me.txtPaymentTerms.Top = 1.54!
+        Me.txtPaymentTerms.Top = 1.76!
         Me.txtPaymentTerms.Width = 2.40!
         Me.txtPaymentTerms.Height = 0.2!
         Me.txtReference.Name = "txtReference"
         Me.txtReference.Left = 2.50!
-        Me.txtReference.Top = 1.54!
+        Me.txtReference.Top = 1.76!
         Me.txtReference.Width = 2.40!
         Me.txtReference.Height = 0.2!
         Me.txtRemarks.Name = "txtRemarks"
         Me.txtRemarks.Left = 5.00!
-        Me.txtRemarks.Top = 1.54!
+        Me.txtRemarks.Top = 1.76!
         Me.txtRemarks.Width = 2.40!
         Me.txtRemarks.Height = 0.2!
         Me.txtTaxWithheld.Name = "txtTaxWithheld"
         Me.txtTaxWithheld.Left = 0.00!
-        Me.txtTaxWithheld.Top = 1.76!
+        Me.txtTaxWithheld.Top = 1.98!
         Me.txtTaxWithheld.Width = 2.40!
         Me.txtTaxWithheld.Height = 0.2!
         Me.txtTotal.Name = "txtTotal"
         Me.txtTotal.Left = 2.50!
-        Me.txtTotal.Top = 1.76!
+        Me.txtTotal.Top = 1.98!
         Me.txtTotal.Width = 2.40!
         Me.txtTotal.Height = 0.2!
         Me.Sections.Add(Me.PageHeader1)

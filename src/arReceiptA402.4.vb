@@ -150,17 +150,17 @@ Partial Public Class arReceiptA402
                 Me.picSignature.Visible = ResourceReader.ReadInt32(189600) <> 0
             End If
 
-            If RecordStore.Product.ShowHeaderText Then
+            If RecordStore.Product.PrintHeaderText Then
                 ' The header is set only when the trimmed text's emptiness equals the stored
                 ' flag. If they differ, the label keeps its designed text and font.
-                If (Trim(RecordStore.Product.HeaderText) = "") = (ResourceReader.ReadInt32(189612) <> 0) Then
-                    Me.lblHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText & StringTable2.GetString(24774)
+                If (Trim(RecordStore.Product.HeaderText1) = "") = (ResourceReader.ReadInt32(189612) <> 0) Then
+                    Me.lblHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText1 & StringTable2.GetString(24774)
                     Me.lblHeader.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189616))
                 End If
             End If
 
             If RecordStore.Product.ShowSubHeader Then
-                Me.lblSubHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.SubHeaderText & StringTable2.GetString(24774)
+                Me.lblSubHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText2 & StringTable2.GetString(24774)
                 Me.lblSubHeader.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189620))
             End If
 

@@ -146,6 +146,7 @@ Partial Public Class arReceiptA402
     Friend WithEvents Label20 As DataDynamics.ActiveReports.Label
     Friend WithEvents Label28 As DataDynamics.ActiveReports.Label
     Friend WithEvents Label5 As DataDynamics.ActiveReports.Label
+    Friend WithEvents chkCard As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents fldAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldItemDesc As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldItemNo As DataDynamics.ActiveReports.TextBox
@@ -153,6 +154,8 @@ Partial Public Class arReceiptA402
     Friend WithEvents fldQty As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldTax As DataDynamics.ActiveReports.TextBox
     Friend WithEvents fldUnit As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblBankName As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCompanyName As DataDynamics.ActiveReports.Label
     Friend WithEvents lblFileNumber As DataDynamics.ActiveReports.Label
     Friend WithEvents lblFooterDate As DataDynamics.ActiveReports.Label
@@ -167,6 +170,8 @@ Partial Public Class arReceiptA402
     Friend WithEvents txtAmountPaid As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAmountReceived As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtBalance As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtBankName As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtChequeDate As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtFooterAddress As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtInvoiceNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtNotes As DataDynamics.ActiveReports.TextBox
@@ -227,6 +232,9 @@ Partial Public Class arReceiptA402
         Me.chkCheque = New DataDynamics.ActiveReports.CheckBox()
         Me.chkTransfer = New DataDynamics.ActiveReports.CheckBox()
         Me.lblDate = New DataDynamics.ActiveReports.Label()
+        Me.chkCard = New DataDynamics.ActiveReports.CheckBox()
+        Me.lblBankName = New DataDynamics.ActiveReports.Label()
+        Me.lblChequeDate = New DataDynamics.ActiveReports.Label()
         Me.lblCompanyName = New DataDynamics.ActiveReports.Label()
         Me.lblFooterDate = New DataDynamics.ActiveReports.Label()
         Me.lblHeader = New DataDynamics.ActiveReports.Label()
@@ -240,6 +248,8 @@ Partial Public Class arReceiptA402
         Me.txtAmountPaid = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmountReceived = New DataDynamics.ActiveReports.TextBox()
         Me.txtBalance = New DataDynamics.ActiveReports.TextBox()
+        Me.txtBankName = New DataDynamics.ActiveReports.TextBox()
+        Me.txtChequeDate = New DataDynamics.ActiveReports.TextBox()
         Me.txtFooterAddress = New DataDynamics.ActiveReports.TextBox()
         Me.txtInvoiceNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtNotes = New DataDynamics.ActiveReports.TextBox()
@@ -470,8 +480,8 @@ Partial Public Class arReceiptA402
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtAddress, Me.chkCash, Me.chkCheque, Me.chkTransfer, Me.lblDate, Me.lblCompanyName, Me.lblFooterDate, Me.lblHeader, Me.lblReceiptNumber, Me.lblReceivedFrom, Me.lblSubHeader, Me.picLogo, Me.picSignature, Me.txtAdvance, Me.txtAmountInWords, Me.txtAmountPaid, Me.txtAmountReceived, Me.txtBalance, Me.txtFooterAddress, Me.txtInvoiceNumber, Me.txtNotes, Me.txtReference, Me.txtTotal})
-        Me.PageFooter1.Height = 1.81!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtAddress, Me.chkCash, Me.chkCheque, Me.chkTransfer, Me.lblDate, Me.chkCard, Me.lblBankName, Me.lblChequeDate, Me.lblCompanyName, Me.lblFooterDate, Me.lblHeader, Me.lblReceiptNumber, Me.lblReceivedFrom, Me.lblSubHeader, Me.picLogo, Me.picSignature, Me.txtAdvance, Me.txtAmountInWords, Me.txtAmountPaid, Me.txtAmountReceived, Me.txtBalance, Me.txtBankName, Me.txtChequeDate, Me.txtFooterAddress, Me.txtInvoiceNumber, Me.txtNotes, Me.txtReference, Me.txtTotal})
+        Me.PageFooter1.Height = 2.25!
         Me.PageFooter1.Name = "PageFooter1"
         Me.txtDiscount.Name = "txtDiscount"
         Me.txtDiscount.Left = 0.00!
@@ -503,94 +513,119 @@ Partial Public Class arReceiptA402
         Me.lblDate.Top = 0.22!
         Me.lblDate.Width = 2.40!
         Me.lblDate.Height = 0.2!
+        Me.chkCard.Name = "chkCard"
+        Me.chkCard.Left = 0.00!
+        Me.chkCard.Top = 0.44!
+        Me.chkCard.Width = 2.40!
+        Me.chkCard.Height = 0.2!
+        Me.lblBankName.Name = "lblBankName"
+        Me.lblBankName.Left = 2.50!
+        Me.lblBankName.Top = 0.44!
+        Me.lblBankName.Width = 2.40!
+        Me.lblBankName.Height = 0.2!
+        Me.lblChequeDate.Name = "lblChequeDate"
+        Me.lblChequeDate.Left = 5.00!
+        Me.lblChequeDate.Top = 0.44!
+        Me.lblChequeDate.Width = 2.40!
+        Me.lblChequeDate.Height = 0.2!
         Me.lblCompanyName.Name = "lblCompanyName"
         Me.lblCompanyName.Left = 0.00!
-        Me.lblCompanyName.Top = 0.44!
+        Me.lblCompanyName.Top = 0.66!
         Me.lblCompanyName.Width = 2.40!
         Me.lblCompanyName.Height = 0.2!
         Me.lblFooterDate.Name = "lblFooterDate"
         Me.lblFooterDate.Left = 2.50!
-        Me.lblFooterDate.Top = 0.44!
+        Me.lblFooterDate.Top = 0.66!
         Me.lblFooterDate.Width = 2.40!
         Me.lblFooterDate.Height = 0.2!
         Me.lblHeader.Name = "lblHeader"
         Me.lblHeader.Left = 5.00!
-        Me.lblHeader.Top = 0.44!
+        Me.lblHeader.Top = 0.66!
         Me.lblHeader.Width = 2.40!
         Me.lblHeader.Height = 0.2!
         Me.lblReceiptNumber.Name = "lblReceiptNumber"
         Me.lblReceiptNumber.Left = 0.00!
-        Me.lblReceiptNumber.Top = 0.66!
+        Me.lblReceiptNumber.Top = 0.88!
         Me.lblReceiptNumber.Width = 2.40!
         Me.lblReceiptNumber.Height = 0.2!
         Me.lblReceivedFrom.Name = "lblReceivedFrom"
         Me.lblReceivedFrom.Left = 2.50!
-        Me.lblReceivedFrom.Top = 0.66!
+        Me.lblReceivedFrom.Top = 0.88!
         Me.lblReceivedFrom.Width = 2.40!
         Me.lblReceivedFrom.Height = 0.2!
         Me.lblSubHeader.Name = "lblSubHeader"
         Me.lblSubHeader.Left = 5.00!
-        Me.lblSubHeader.Top = 0.66!
+        Me.lblSubHeader.Top = 0.88!
         Me.lblSubHeader.Width = 2.40!
         Me.lblSubHeader.Height = 0.2!
         Me.picLogo.Name = "picLogo"
         Me.picLogo.Left = 0.00!
-        Me.picLogo.Top = 0.88!
+        Me.picLogo.Top = 1.10!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.picSignature.Name = "picSignature"
         Me.picSignature.Left = 2.50!
-        Me.picSignature.Top = 0.88!
+        Me.picSignature.Top = 1.10!
         Me.picSignature.Width = 2.40!
         Me.picSignature.Height = 0.2!
         Me.txtAdvance.Name = "txtAdvance"
         Me.txtAdvance.Left = 5.00!
-        Me.txtAdvance.Top = 0.88!
+        Me.txtAdvance.Top = 1.10!
         Me.txtAdvance.Width = 2.40!
         Me.txtAdvance.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
         Me.txtAmountInWords.Left = 0.00!
-        Me.txtAmountInWords.Top = 1.10!
+        Me.txtAmountInWords.Top = 1.32!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
         Me.txtAmountPaid.Name = "txtAmountPaid"
         Me.txtAmountPaid.Left = 2.50!
-        Me.txtAmountPaid.Top = 1.10!
+        Me.txtAmountPaid.Top = 1.32!
         Me.txtAmountPaid.Width = 2.40!
         Me.txtAmountPaid.Height = 0.2!
         Me.txtAmountReceived.Name = "txtAmountReceived"
         Me.txtAmountReceived.Left = 5.00!
-        Me.txtAmountReceived.Top = 1.10!
+        Me.txtAmountReceived.Top = 1.32!
         Me.txtAmountReceived.Width = 2.40!
         Me.txtAmountReceived.Height = 0.2!
         Me.txtBalance.Name = "txtBalance"
         Me.txtBalance.Left = 0.00!
-        Me.txtBalance.Top = 1.32!
+        Me.txtBalance.Top = 1.54!
         Me.txtBalance.Width = 2.40!
         Me.txtBalance.Height = 0.2!
+        Me.txtBankName.Name = "txtBankName"
+        Me.txtBankName.Left = 2.50!
+        Me.txtBankName.Top = 1.54!
+        Me.txtBankName.Width = 2.40!
+        Me.txtBankName.Height = 0.2!
+        Me.txtChequeDate.Name = "txtChequeDate"
+        Me.txtChequeDate.Left = 5.00!
+        Me.txtChequeDate.Top = 1.54!
+        Me.txtChequeDate.Width = 2.40!
+        Me.txtChequeDate.Height = 0.2!
         Me.txtFooterAddress.Name = "txtFooterAddress"
-        Me.txtFooterAddress.Left = 2.50!
-        Me.txtFooterAddress.Top = 1.32!
+        Me.txtFooterAddress.Left = 0.00!
+        Me.txtFooterAddress.Top = 1.76!
         Me.txtFooterAddress.Width = 2.40!
         Me.txtFooterAddress.Height = 0.2!
         Me.txtInvoiceNumber.Name = "txtInvoiceNumber"
-        Me.txtInvoiceNumber.Left = 5.00!
-        Me.txtInvoiceNumber.Top = 1.32!
+        Me.txtInvoiceNumber.Left = 2.50!
+        Me.txtInvoiceNumber.Top = 1.76!
         Me.txtInvoiceNumber.Width = 2.40!
         Me.txtInvoiceNumber.Height = 0.2!
         Me.txtNotes.Name = "txtNotes"
-        Me.txtNotes.Left = 0.00!
-        Me.txtNotes.Top = 1.54!
+        Me.txtNotes.Left = 5.00!
+        Me.txtNotes.Top = 1.76!
         Me.txtNotes.Width = 2.40!
         Me.txtNotes.Height = 0.2!
         Me.txtReference.Name = "txtReference"
-        Me.txtReference.Left = 2.50!
-        Me.txtReference.Top = 1.54!
+        Me.txtReference.Left = 0.00!
+        Me.txtReference.Top = 1.98!
         Me.txtReference.Width = 2.40!
         Me.txtReference.Height = 0.2!
         Me.txtTotal.Name = "txtTotal"
-        Me.txtTotal.Left = 5.00!
-        Me.txtTotal.Top = 1.54!
+        Me.txtTotal.Left = 2.50!
+        Me.txtTotal.Top = 1.98!
         Me.txtTotal.Width = 2.40!
         Me.txtTotal.Height = 0.2!
         Me.Sections.Add(Me.HeaderSection)

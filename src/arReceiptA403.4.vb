@@ -130,7 +130,7 @@ Partial Public Class arReceiptA403
             txtReceivedFrom.Text = objInvoice._customerNameTextBox.Text
 
             ' Logo
-            rst = RecordStore.Defaults.ShowLogo
+            rst = RecordStore.Product.ShowLogo
             If rst Then
                 ' The file is checked before loading, so a missing logo changes only the
                 ' visibility and no load is attempted.
@@ -146,11 +146,11 @@ Partial Public Class arReceiptA403
             End If
 
             ' Stamp
-            blnFound = RecordStore.Defaults.ShowStamp
+            blnFound = RecordStore.Product.ShowStamp
             If blnFound Then
-                rst = File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.StampFile)
+                rst = File.Exists(DatabaseModule.MessageText & RecordStore.Product.StampFile)
                 If rst Then
-                    picStamp.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.StampFile)
+                    picStamp.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.StampFile)
                     picStamp.Visible = ResourceReader.ReadInt32(193788) <> 0
                 Else
                     picStamp.Visible = ResourceReader.ReadInt32(193792) <> 0
@@ -160,26 +160,26 @@ Partial Public Class arReceiptA403
             End If
 
             ' Registration No
-            blnFound = RecordStore.Defaults.ShowRegNo
+            blnFound = RecordStore.Product.ShowRegNo
             If blnFound Then
                 ' The label is filled only when the emptiness of the registration number agrees
                 ' with the configured flag.
-                rst = ((RecordStore.Defaults.RegNo.Trim() = "") = (ResourceReader.ReadInt32(193808) <> 0))
+                rst = ((RecordStore.Product.RegistrationNo.Trim() = "") = (ResourceReader.ReadInt32(193808) <> 0))
                 If rst Then
-                    lblRegNo.Text = StringTable2.GetString(303845) & RecordStore.Defaults.RegNo & StringTable2.GetString(24774)
+                    lblRegNo.Text = StringTable2.GetString(303845) & RecordStore.Product.RegistrationNo & StringTable2.GetString(24774)
                     lblRegNo.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(193812))
                 End If
             End If
 
             ' Tax Registration No
-            blnFound = RecordStore.Defaults.ShowGstNo
+            blnFound = RecordStore.Product.ShowTaxId
             If blnFound Then
-                lblGstNo.Text = StringTable2.GetString(303845) & RecordStore.Defaults.GstNo & StringTable2.GetString(24774)
+                lblGstNo.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
                 lblGstNo.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(193816))
             End If
 
             ' Print Date
-            blnFound = RecordStore.Defaults.ShowPrintDate
+            blnFound = RecordStore.Product.ShowPrintDate
             If blnFound Then
                 ' The print date needs both the company setting and the form's checkbox. The
                 ' receipt date below needs only the checkbox.
@@ -200,7 +200,7 @@ Partial Public Class arReceiptA403
         End If
 
         ' Company Name
-        lblCompanyName.Text = "" & RecordStore.Defaults.CompanyName
+        lblCompanyName.Text = "" & RecordStore.Product.CompanyName
 
         ' Title
         receiptType = ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
@@ -214,15 +214,15 @@ Partial Public Class arReceiptA403
         End If
 
         ' Note
-        txtNote.Text = "" & RecordStore.Defaults.ReceiptNote.Trim()
+        txtNote.Text = "" & RecordStore.Product.ReceiptNote.Trim()
 
         ' The alternative note is used only when its emptiness agrees with the configured flag.
         ' Otherwise the main receipt note is repeated in the sign-off area.
-        blnFound = ((RecordStore.Defaults.ReceiptNoteAlt = "") = (ResourceReader.ReadInt32(193840) <> 0))
+        blnFound = ((RecordStore.Product.ReceiptNoteAlt = "") = (ResourceReader.ReadInt32(193840) <> 0))
         If blnFound Then
-            txtSignNote.Text = "" & RecordStore.Defaults.ReceiptNoteAlt.Trim()
+            txtSignNote.Text = "" & RecordStore.Product.ReceiptNoteAlt.Trim()
         Else
-            txtSignNote.Text = "" & RecordStore.Defaults.ReceiptNote.Trim()
+            txtSignNote.Text = "" & RecordStore.Product.ReceiptNote.Trim()
         End If
 
         ' Receipt Reference

@@ -120,7 +120,7 @@ Partial Public Class arReceiptA404
 
             Me.txtSVC_DETAIL_DESC_ARD.Text = FI.txtSVC_DETAIL_DESC_ARD.Text
 
-            If RecordStore.Defaults.ShowLogo Then
+            If RecordStore.Product.ShowLogo Then
                 ' The file path is MessageText followed by the configured file name. The
                 ' File.Exists check keeps Image.FromFile from throwing on a missing file. The
                 ' loaded file stays locked while the image is alive.
@@ -134,9 +134,9 @@ Partial Public Class arReceiptA404
                 Me.picLogo.Visible = ResourceReader.ReadInt32(198056) <> 0
             End If
 
-            If RecordStore.Defaults.ShowSignature Then
-                If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile) Then
-                    Me.picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile)
+            If RecordStore.Product.ShowSignature Then
+                If File.Exists(DatabaseModule.MessageText & RecordStore.Product.SignatureFile) Then
+                    Me.picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SignatureFile)
                     Me.picSignature.Visible = ResourceReader.ReadInt32(198060) <> 0
                 Else
                     Me.picSignature.Visible = ResourceReader.ReadInt32(198064) <> 0
@@ -145,23 +145,23 @@ Partial Public Class arReceiptA404
                 Me.picSignature.Visible = ResourceReader.ReadInt32(198068) <> 0
             End If
 
-            If RecordStore.Defaults.ShowHeader1 Then
+            If RecordStore.Product.ShowHeader1 Then
                 ' Header 1 is skipped when its text is only blanks. Header 2 below is set whenever
                 ' its flag is on.
-                If Trim(RecordStore.Defaults.Header1) <> "" Then
-                    Me.lblHeader1.Text = StringTable2.GetString(303845) & RecordStore.Defaults.Header1 & StringTable2.GetString(24774)
+                If Trim(RecordStore.Product.HeaderLine1) <> "" Then
+                    Me.lblHeader1.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderLine1 & StringTable2.GetString(24774)
                     Me.lblHeader1.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198084))
                 End If
             End If
 
-            If RecordStore.Defaults.ShowHeader2 Then
-                Me.lblHeader2.Text = StringTable2.GetString(303845) & RecordStore.Defaults.Header2 & StringTable2.GetString(24774)
+            If RecordStore.Product.ShowHeader2 Then
+                Me.lblHeader2.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderLine2 & StringTable2.GetString(24774)
                 Me.lblHeader2.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198088))
             End If
 
             ' txtDateNow needs both the default setting and the form checkbox. TxtDateData below
             ' needs only the checkbox.
-            If RecordStore.Defaults.ShowDate Then
+            If RecordStore.Product.ShowDate Then
                 If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
                     Me.txtDateNow.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                     Me.txtDateNow.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198092))
@@ -175,7 +175,7 @@ Partial Public Class arReceiptA404
             FI = Nothing
         End If
 
-        Me.txtTO.Text = "" & RecordStore.Defaults.ReceivedFrom
+        Me.txtTO.Text = "" & RecordStore.Product.ReceivedFrom
         i = ReportContext.ActiveDocument.InvoiceDetail._paymentTypeComboBox.SelectedIndex
         ' The title prefix depends on the payment type and is chosen even when no invoice number
         ' is present.
@@ -184,13 +184,13 @@ Partial Public Class arReceiptA404
         Else
             Me.txtReceiptTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End If
-        Me.txtNOTE.Text = "" & Trim(RecordStore.Defaults.FooterNote)
+        Me.txtNOTE.Text = "" & Trim(RecordStore.Product.FooterText)
         ' An empty second footer note falls back to the first, so both note areas may show the
         ' same text.
-        If RecordStore.Defaults.FooterNote2 <> "" Then
-            Me.txtBottomNote.Text = "" & Trim(RecordStore.Defaults.FooterNote2)
+        If RecordStore.Product.FooterNote2 <> "" Then
+            Me.txtBottomNote.Text = "" & Trim(RecordStore.Product.FooterNote2)
         Else
-            Me.txtBottomNote.Text = "" & Trim(RecordStore.Defaults.FooterNote)
+            Me.txtBottomNote.Text = "" & Trim(RecordStore.Product.FooterText)
         End If
         Me.txtReceiptTitle2.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
     End Sub

@@ -118,12 +118,12 @@ Partial Public Class arReceiptA404
         ' built once for the test and again for the load. When this test passes and chkShowLogo is
         ' ticked, the four InstanceHolder126 calls on the company text boxes are skipped; every
         ' other path makes them.
-        showBlock = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
+        showBlock = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim flag As Boolean
         If showBlock Then
             flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If flag Then
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(198192) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -163,7 +163,7 @@ Partial Public Class arReceiptA404
 
         ' The branch name is added to the company name only when the BranchName test passes.
         ' Otherwise the name alone goes through DayHolder with an empty prefix.
-        flag = (If(SlotHolder106.Execute(RecordStore.Product.BranchName, "", ResourceReader.ReadInt32(198244) <> 0) = ResourceReader.ReadInt32(198248), 1, 0) = ResourceReader.ReadInt32(198252))
+        flag = (If(SlotHolder106.Execute(RecordStore.Product.Branch, "", ResourceReader.ReadInt32(198244) <> 0) = ResourceReader.ReadInt32(198248), 1, 0) = ResourceReader.ReadInt32(198252))
         If flag Then
             Dim targetBox As DataDynamics.ActiveReports.TextBox = txtCompanyName
             ' The array length and every index are read at run time. Each index must be below the
@@ -172,7 +172,7 @@ Partial Public Class arReceiptA404
             parts(ResourceReader.ReadInt32(198260)) = ""
             parts(ResourceReader.ReadInt32(198264)) = SelfHolder042.Execute(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(198268)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(198272)) = RecordStore.Product.BranchName
+            parts(ResourceReader.ReadInt32(198272)) = RecordStore.Product.Branch
             parts(ResourceReader.ReadInt32(198276)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(targetBox, SharedHolder031.Execute(parts))
         Else
@@ -184,7 +184,7 @@ Partial Public Class arReceiptA404
         ' fax-only label is a different string from the fax label used when both values are
         ' present.
         contactText = String.Empty
-        flag = (If(RecordStore.Product.IsAlternateLayout, 1, 0) = ResourceReader.ReadInt32(198280))
+        flag = (If(RecordStore.Product.FormatoAlternativo, 1, 0) = ResourceReader.ReadInt32(198280))
         If flag Then
             showBlock = (If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(198284) <> 0) = ResourceReader.ReadInt32(198288), 1, 0) = ResourceReader.ReadInt32(198292)) And (If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(198296) <> 0) = ResourceReader.ReadInt32(198300), 1, 0) = ResourceReader.ReadInt32(198304))
             If showBlock Then
@@ -242,9 +242,9 @@ Partial Public Class arReceiptA404
         ' AddressLine raw, with 69591 and then 69588 twice. The alternate layout otherwise wraps
         ' it and uses 69574, 69581 and 69588. The standard layout uses it raw with 69588 three
         ' times.
-        flag = (If(RecordStore.Product.IsAlternateLayout, 1, 0) = ResourceReader.ReadInt32(198476))
+        flag = (If(RecordStore.Product.FormatoAlternativo, 1, 0) = ResourceReader.ReadInt32(198476))
         If flag Then
-            showBlock = SlotHolder106.Execute(SelfHolder042.Execute(RecordStore.Product.District), StringTable2.GetString(109006), ResourceReader.ReadInt32(198480) <> 0) = ResourceReader.ReadInt32(198484)
+            showBlock = SlotHolder106.Execute(SelfHolder042.Execute(RecordStore.Product.Area), StringTable2.GetString(109006), ResourceReader.ReadInt32(198480) <> 0) = ResourceReader.ReadInt32(198484)
             If showBlock Then
                 Dim targetBox As DataDynamics.ActiveReports.TextBox = txtAddress
                 ' Eleven slots are filled here, so the length read for this array must cover all
@@ -252,13 +252,13 @@ Partial Public Class arReceiptA404
                 ' empty.
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(198488))
                 parts(ResourceReader.ReadInt32(198492)) = ""
-                parts(ResourceReader.ReadInt32(198496)) = RecordStore.Product.AddressLine
+                parts(ResourceReader.ReadInt32(198496)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(198500)) = StringTable2.GetString(69591)
                 parts(ResourceReader.ReadInt32(198504)) = SelfHolder042.Execute(RecordStore.Product.Ward)
                 parts(ResourceReader.ReadInt32(198508)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(198512)) = SelfHolder042.Execute(RecordStore.Product.District)
+                parts(ResourceReader.ReadInt32(198512)) = SelfHolder042.Execute(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(198516)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(198520)) = SelfHolder042.Execute(RecordStore.Product.Province)
+                parts(ResourceReader.ReadInt32(198520)) = SelfHolder042.Execute(RecordStore.Product.Provincia)
                 parts(ResourceReader.ReadInt32(198524)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(198528)) = contactText
                 ProtectedSelfHolder040.Invoke(targetBox, SharedHolder031.Execute(parts))
@@ -266,13 +266,13 @@ Partial Public Class arReceiptA404
                 Dim targetBox As DataDynamics.ActiveReports.TextBox = txtAddress
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(198532))
                 parts(ResourceReader.ReadInt32(198536)) = ""
-                parts(ResourceReader.ReadInt32(198540)) = SelfHolder042.Execute(RecordStore.Product.AddressLine)
+                parts(ResourceReader.ReadInt32(198540)) = SelfHolder042.Execute(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(198544)) = StringTable2.GetString(69574)
                 parts(ResourceReader.ReadInt32(198548)) = SelfHolder042.Execute(RecordStore.Product.Ward)
                 parts(ResourceReader.ReadInt32(198552)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(198556)) = SelfHolder042.Execute(RecordStore.Product.District)
+                parts(ResourceReader.ReadInt32(198556)) = SelfHolder042.Execute(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(198560)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(198564)) = SelfHolder042.Execute(RecordStore.Product.Province)
+                parts(ResourceReader.ReadInt32(198564)) = SelfHolder042.Execute(RecordStore.Product.Provincia)
                 parts(ResourceReader.ReadInt32(198568)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(198572)) = contactText
                 ProtectedSelfHolder040.Invoke(targetBox, SharedHolder031.Execute(parts))
@@ -281,13 +281,13 @@ Partial Public Class arReceiptA404
             Dim targetBox As DataDynamics.ActiveReports.TextBox = txtAddress
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(198576))
             parts(ResourceReader.ReadInt32(198580)) = ""
-            parts(ResourceReader.ReadInt32(198584)) = RecordStore.Product.AddressLine
+            parts(ResourceReader.ReadInt32(198584)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(198588)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(198592)) = SelfHolder042.Execute(RecordStore.Product.Ward)
             parts(ResourceReader.ReadInt32(198596)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(198600)) = SelfHolder042.Execute(RecordStore.Product.District)
+            parts(ResourceReader.ReadInt32(198600)) = SelfHolder042.Execute(RecordStore.Product.Area)
             parts(ResourceReader.ReadInt32(198604)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(198608)) = SelfHolder042.Execute(RecordStore.Product.Province)
+            parts(ResourceReader.ReadInt32(198608)) = SelfHolder042.Execute(RecordStore.Product.Provincia)
             parts(ResourceReader.ReadInt32(198612)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(198616)) = contactText
             ProtectedSelfHolder040.Invoke(targetBox, SharedHolder031.Execute(parts))
@@ -299,7 +299,7 @@ Partial Public Class arReceiptA404
         If flag Then
             ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Execute(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), webText))
         End If
-        ProtectedSelfHolder040.Invoke(txtTaxCode, DayHolder.Execute("", RecordStore.Product.TaxCode))
+        ProtectedSelfHolder040.Invoke(txtTaxCode, DayHolder.Execute("", RecordStore.Product.TaxNumber))
 
         ' From here on, fields are read through this captured reference instead of
         ' ReportContext.ActiveDocument.InvoiceDetail.

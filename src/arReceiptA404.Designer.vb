@@ -109,6 +109,8 @@ Partial Public Class arReceiptA404
     Friend WithEvents lblHeader2 As DataDynamics.ActiveReports.Label
     Friend WithEvents lblIssueDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblNote As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaidDate As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblRefNum As DataDynamics.ActiveReports.Label
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents picSignature As DataDynamics.ActiveReports.Picture
     Friend WithEvents txtAR_PAYMENT As DataDynamics.ActiveReports.TextBox
@@ -129,6 +131,8 @@ Partial Public Class arReceiptA404
     Friend WithEvents txtINV_CREDIT As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtINV_DISCOUNT As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtINV_NUMBER As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtINV_PaidDate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtINV_REF_NUM As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtINV_TOTAL As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtIssueDate As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtItemCode As DataDynamics.ActiveReports.TextBox
@@ -139,6 +143,10 @@ Partial Public Class arReceiptA404
     Friend WithEvents txtPhone As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtQuantity As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtREP_EMAIL As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReceiptCopyFor1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReceiptCopyFor2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReceiptCopyFor3 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReceiptCopyFor4 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReceiptNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReceiptTitle As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReceiptTitle2 As DataDynamics.ActiveReports.TextBox
@@ -217,6 +225,8 @@ Partial Public Class arReceiptA404
         Me.TxtDateData = New DataDynamics.ActiveReports.TextBox()
         Me.lblHeader1 = New DataDynamics.ActiveReports.Label()
         Me.lblHeader2 = New DataDynamics.ActiveReports.Label()
+        Me.lblPaidDate = New DataDynamics.ActiveReports.Label()
+        Me.lblRefNum = New DataDynamics.ActiveReports.Label()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
         Me.picSignature = New DataDynamics.ActiveReports.Picture()
         Me.txtAR_PAYMENT = New DataDynamics.ActiveReports.TextBox()
@@ -228,10 +238,16 @@ Partial Public Class arReceiptA404
         Me.txtINV_CREDIT = New DataDynamics.ActiveReports.TextBox()
         Me.txtINV_DISCOUNT = New DataDynamics.ActiveReports.TextBox()
         Me.txtINV_NUMBER = New DataDynamics.ActiveReports.TextBox()
+        Me.txtINV_PaidDate = New DataDynamics.ActiveReports.TextBox()
+        Me.txtINV_REF_NUM = New DataDynamics.ActiveReports.TextBox()
         Me.txtINV_TOTAL = New DataDynamics.ActiveReports.TextBox()
         Me.txtNOTE = New DataDynamics.ActiveReports.TextBox()
         Me.txtPaymentTotal_SUM = New DataDynamics.ActiveReports.TextBox()
         Me.txtREP_EMAIL = New DataDynamics.ActiveReports.TextBox()
+        Me.txtReceiptCopyFor1 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtReceiptCopyFor2 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtReceiptCopyFor3 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtReceiptCopyFor4 = New DataDynamics.ActiveReports.TextBox()
         Me.txtReceiptTitle = New DataDynamics.ActiveReports.TextBox()
         Me.txtReceiptTitle2 = New DataDynamics.ActiveReports.TextBox()
         Me.txtSVC_DETAIL_DESC_ARD = New DataDynamics.ActiveReports.TextBox()
@@ -561,8 +577,8 @@ Partial Public Class arReceiptA404
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TxtDateData, Me.lblHeader1, Me.lblHeader2, Me.picLogo, Me.picSignature, Me.txtAR_PAYMENT, Me.txtAmountInWords, Me.txtBottomNote, Me.txtCUS_NAME, Me.txtCurrentDue, Me.txtDateNow, Me.txtINV_CREDIT, Me.txtINV_DISCOUNT, Me.txtINV_NUMBER, Me.txtINV_TOTAL, Me.txtNOTE, Me.txtPaymentTotal_SUM, Me.txtREP_EMAIL, Me.txtReceiptTitle, Me.txtReceiptTitle2, Me.txtSVC_DETAIL_DESC_ARD, Me.txtTO})
-        Me.PageFooter1.Height = 1.81!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TxtDateData, Me.lblHeader1, Me.lblHeader2, Me.lblPaidDate, Me.lblRefNum, Me.picLogo, Me.picSignature, Me.txtAR_PAYMENT, Me.txtAmountInWords, Me.txtBottomNote, Me.txtCUS_NAME, Me.txtCurrentDue, Me.txtDateNow, Me.txtINV_CREDIT, Me.txtINV_DISCOUNT, Me.txtINV_NUMBER, Me.txtINV_PaidDate, Me.txtINV_REF_NUM, Me.txtINV_TOTAL, Me.txtNOTE, Me.txtPaymentTotal_SUM, Me.txtREP_EMAIL, Me.txtReceiptCopyFor1, Me.txtReceiptCopyFor2, Me.txtReceiptCopyFor3, Me.txtReceiptCopyFor4, Me.txtReceiptTitle, Me.txtReceiptTitle2, Me.txtSVC_DETAIL_DESC_ARD, Me.txtTO})
+        Me.PageFooter1.Height = 2.25!
         Me.PageFooter1.Name = "PageFooter1"
         Me.TxtDateData.Name = "TxtDateData"
         Me.TxtDateData.Left = 0.00!
@@ -579,99 +595,139 @@ Partial Public Class arReceiptA404
         Me.lblHeader2.Top = 0.00!
         Me.lblHeader2.Width = 2.40!
         Me.lblHeader2.Height = 0.2!
+        Me.lblPaidDate.Name = "lblPaidDate"
+        Me.lblPaidDate.Left = 0.00!
+        Me.lblPaidDate.Top = 0.22!
+        Me.lblPaidDate.Width = 2.40!
+        Me.lblPaidDate.Height = 0.2!
+        Me.lblRefNum.Name = "lblRefNum"
+        Me.lblRefNum.Left = 2.50!
+        Me.lblRefNum.Top = 0.22!
+        Me.lblRefNum.Width = 2.40!
+        Me.lblRefNum.Height = 0.2!
         Me.picLogo.Name = "picLogo"
-        Me.picLogo.Left = 0.00!
+        Me.picLogo.Left = 5.00!
         Me.picLogo.Top = 0.22!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.picSignature.Name = "picSignature"
-        Me.picSignature.Left = 2.50!
-        Me.picSignature.Top = 0.22!
+        Me.picSignature.Left = 0.00!
+        Me.picSignature.Top = 0.44!
         Me.picSignature.Width = 2.40!
         Me.picSignature.Height = 0.2!
         Me.txtAR_PAYMENT.Name = "txtAR_PAYMENT"
-        Me.txtAR_PAYMENT.Left = 5.00!
-        Me.txtAR_PAYMENT.Top = 0.22!
+        Me.txtAR_PAYMENT.Left = 2.50!
+        Me.txtAR_PAYMENT.Top = 0.44!
         Me.txtAR_PAYMENT.Width = 2.40!
         Me.txtAR_PAYMENT.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 0.00!
+        Me.txtAmountInWords.Left = 5.00!
         Me.txtAmountInWords.Top = 0.44!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
         Me.txtBottomNote.Name = "txtBottomNote"
-        Me.txtBottomNote.Left = 2.50!
-        Me.txtBottomNote.Top = 0.44!
+        Me.txtBottomNote.Left = 0.00!
+        Me.txtBottomNote.Top = 0.66!
         Me.txtBottomNote.Width = 2.40!
         Me.txtBottomNote.Height = 0.2!
         Me.txtCUS_NAME.Name = "txtCUS_NAME"
-        Me.txtCUS_NAME.Left = 5.00!
-        Me.txtCUS_NAME.Top = 0.44!
+        Me.txtCUS_NAME.Left = 2.50!
+        Me.txtCUS_NAME.Top = 0.66!
         Me.txtCUS_NAME.Width = 2.40!
         Me.txtCUS_NAME.Height = 0.2!
         Me.txtCurrentDue.Name = "txtCurrentDue"
-        Me.txtCurrentDue.Left = 0.00!
+        Me.txtCurrentDue.Left = 5.00!
         Me.txtCurrentDue.Top = 0.66!
         Me.txtCurrentDue.Width = 2.40!
         Me.txtCurrentDue.Height = 0.2!
         Me.txtDateNow.Name = "txtDateNow"
-        Me.txtDateNow.Left = 2.50!
-        Me.txtDateNow.Top = 0.66!
+        Me.txtDateNow.Left = 0.00!
+        Me.txtDateNow.Top = 0.88!
         Me.txtDateNow.Width = 2.40!
         Me.txtDateNow.Height = 0.2!
         Me.txtINV_CREDIT.Name = "txtINV_CREDIT"
-        Me.txtINV_CREDIT.Left = 5.00!
-        Me.txtINV_CREDIT.Top = 0.66!
+        Me.txtINV_CREDIT.Left = 2.50!
+        Me.txtINV_CREDIT.Top = 0.88!
         Me.txtINV_CREDIT.Width = 2.40!
         Me.txtINV_CREDIT.Height = 0.2!
         Me.txtINV_DISCOUNT.Name = "txtINV_DISCOUNT"
-        Me.txtINV_DISCOUNT.Left = 0.00!
+        Me.txtINV_DISCOUNT.Left = 5.00!
         Me.txtINV_DISCOUNT.Top = 0.88!
         Me.txtINV_DISCOUNT.Width = 2.40!
         Me.txtINV_DISCOUNT.Height = 0.2!
         Me.txtINV_NUMBER.Name = "txtINV_NUMBER"
-        Me.txtINV_NUMBER.Left = 2.50!
-        Me.txtINV_NUMBER.Top = 0.88!
+        Me.txtINV_NUMBER.Left = 0.00!
+        Me.txtINV_NUMBER.Top = 1.10!
         Me.txtINV_NUMBER.Width = 2.40!
         Me.txtINV_NUMBER.Height = 0.2!
+        Me.txtINV_PaidDate.Name = "txtINV_PaidDate"
+        Me.txtINV_PaidDate.Left = 2.50!
+        Me.txtINV_PaidDate.Top = 1.10!
+        Me.txtINV_PaidDate.Width = 2.40!
+        Me.txtINV_PaidDate.Height = 0.2!
+        Me.txtINV_REF_NUM.Name = "txtINV_REF_NUM"
+        Me.txtINV_REF_NUM.Left = 5.00!
+        Me.txtINV_REF_NUM.Top = 1.10!
+        Me.txtINV_REF_NUM.Width = 2.40!
+        Me.txtINV_REF_NUM.Height = 0.2!
         Me.txtINV_TOTAL.Name = "txtINV_TOTAL"
-        Me.txtINV_TOTAL.Left = 5.00!
-        Me.txtINV_TOTAL.Top = 0.88!
+        Me.txtINV_TOTAL.Left = 0.00!
+        Me.txtINV_TOTAL.Top = 1.32!
         Me.txtINV_TOTAL.Width = 2.40!
         Me.txtINV_TOTAL.Height = 0.2!
         Me.txtNOTE.Name = "txtNOTE"
-        Me.txtNOTE.Left = 0.00!
-        Me.txtNOTE.Top = 1.10!
+        Me.txtNOTE.Left = 2.50!
+        Me.txtNOTE.Top = 1.32!
         Me.txtNOTE.Width = 2.40!
         Me.txtNOTE.Height = 0.2!
         Me.txtPaymentTotal_SUM.Name = "txtPaymentTotal_SUM"
-        Me.txtPaymentTotal_SUM.Left = 2.50!
-        Me.txtPaymentTotal_SUM.Top = 1.10!
+        Me.txtPaymentTotal_SUM.Left = 5.00!
+        Me.txtPaymentTotal_SUM.Top = 1.32!
         Me.txtPaymentTotal_SUM.Width = 2.40!
         Me.txtPaymentTotal_SUM.Height = 0.2!
         Me.txtREP_EMAIL.Name = "txtREP_EMAIL"
-        Me.txtREP_EMAIL.Left = 5.00!
-        Me.txtREP_EMAIL.Top = 1.10!
+        Me.txtREP_EMAIL.Left = 0.00!
+        Me.txtREP_EMAIL.Top = 1.54!
         Me.txtREP_EMAIL.Width = 2.40!
         Me.txtREP_EMAIL.Height = 0.2!
+        Me.txtReceiptCopyFor1.Name = "txtReceiptCopyFor1"
+        Me.txtReceiptCopyFor1.Left = 2.50!
+        Me.txtReceiptCopyFor1.Top = 1.54!
+        Me.txtReceiptCopyFor1.Width = 2.40!
+        Me.txtReceiptCopyFor1.Height = 0.2!
+        Me.txtReceiptCopyFor2.Name = "txtReceiptCopyFor2"
+        Me.txtReceiptCopyFor2.Left = 5.00!
+        Me.txtReceiptCopyFor2.Top = 1.54!
+        Me.txtReceiptCopyFor2.Width = 2.40!
+        Me.txtReceiptCopyFor2.Height = 0.2!
+        Me.txtReceiptCopyFor3.Name = "txtReceiptCopyFor3"
+        Me.txtReceiptCopyFor3.Left = 0.00!
+        Me.txtReceiptCopyFor3.Top = 1.76!
+        Me.txtReceiptCopyFor3.Width = 2.40!
+        Me.txtReceiptCopyFor3.Height = 0.2!
+        Me.txtReceiptCopyFor4.Name = "txtReceiptCopyFor4"
+        Me.txtReceiptCopyFor4.Left = 2.50!
+        Me.txtReceiptCopyFor4.Top = 1.76!
+        Me.txtReceiptCopyFor4.Width = 2.40!
+        Me.txtReceiptCopyFor4.Height = 0.2!
         Me.txtReceiptTitle.Name = "txtReceiptTitle"
-        Me.txtReceiptTitle.Left = 0.00!
-        Me.txtReceiptTitle.Top = 1.32!
+        Me.txtReceiptTitle.Left = 5.00!
+        Me.txtReceiptTitle.Top = 1.76!
         Me.txtReceiptTitle.Width = 2.40!
         Me.txtReceiptTitle.Height = 0.2!
         Me.txtReceiptTitle2.Name = "txtReceiptTitle2"
-        Me.txtReceiptTitle2.Left = 2.50!
-        Me.txtReceiptTitle2.Top = 1.32!
+        Me.txtReceiptTitle2.Left = 0.00!
+        Me.txtReceiptTitle2.Top = 1.98!
         Me.txtReceiptTitle2.Width = 2.40!
         Me.txtReceiptTitle2.Height = 0.2!
         Me.txtSVC_DETAIL_DESC_ARD.Name = "txtSVC_DETAIL_DESC_ARD"
-        Me.txtSVC_DETAIL_DESC_ARD.Left = 5.00!
-        Me.txtSVC_DETAIL_DESC_ARD.Top = 1.32!
+        Me.txtSVC_DETAIL_DESC_ARD.Left = 2.50!
+        Me.txtSVC_DETAIL_DESC_ARD.Top = 1.98!
         Me.txtSVC_DETAIL_DESC_ARD.Width = 2.40!
         Me.txtSVC_DETAIL_DESC_ARD.Height = 0.2!
         Me.txtTO.Name = "txtTO"
-        Me.txtTO.Left = 0.00!
-        Me.txtTO.Top = 1.54!
+        Me.txtTO.Left = 5.00!
+        Me.txtTO.Top = 1.98!
         Me.txtTO.Width = 2.40!
         Me.txtTO.Height = 0.2!
         Me.Sections.Add(Me.PageHeader1)

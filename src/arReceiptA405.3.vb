@@ -69,7 +69,7 @@ Partial Public Class arReceiptA405
 				ProtectedSelfHolder040.Invoke(txtTotal, Holder045.Invoke(detailForm.txtEmptyValue))
 				ProtectedSelfHolder040.Invoke(txtTotalInWords, "")
 			End If
-			x = RecordStore.Defaults.ShowLogo
+			x = RecordStore.Product.ShowLogo
 			If x Then
 				y = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile))
 				If y Then
@@ -81,11 +81,11 @@ Partial Public Class arReceiptA405
 			Else
 				Holder009.Invoke(picLogo, ResourceReader.ReadInt32(201176) <> 0)
 			End If
-			y = RecordStore.Defaults.ShowSecondLogo
+			y = RecordStore.Product.ShowSecondLogo
 			If y Then
-				x = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.SecondLogoFile))
+				x = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.SecondLogoFile))
 				If x Then
-					InstanceHolder113.Invoke(picSecondLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.SecondLogoFile)))
+					InstanceHolder113.Invoke(picSecondLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.SecondLogoFile)))
 					Holder009.Invoke(picSecondLogo, ResourceReader.ReadInt32(201180) <> 0)
 				Else
 					Holder009.Invoke(picSecondLogo, ResourceReader.ReadInt32(201184) <> 0)
@@ -93,20 +93,20 @@ Partial Public Class arReceiptA405
 			Else
 				Holder009.Invoke(picSecondLogo, ResourceReader.ReadInt32(201188) <> 0)
 			End If
-			y = RecordStore.Defaults.ShowHeaderLine1
+			y = RecordStore.Product.ShowHeader1
 			If y Then
-				x = If(SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Defaults.HeaderLine1), "", ResourceReader.ReadInt32(201192) <> 0) = ResourceReader.ReadInt32(201196), 1, 0) = ResourceReader.ReadInt32(201200)
+				x = If(SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.HeaderLine1), "", ResourceReader.ReadInt32(201192) <> 0) = ResourceReader.ReadInt32(201196), 1, 0) = ResourceReader.ReadInt32(201200)
 				If x Then
-					TextSetter.Invoke(lblHeaderLine1, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Defaults.HeaderLine1, StringTable2.GetString(24774)))
+					TextSetter.Invoke(lblHeaderLine1, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Product.HeaderLine1, StringTable2.GetString(24774)))
 					Holder0452.Invoke(lblHeaderLine1, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(201204)))
 				End If
 			End If
-			y = RecordStore.Defaults.ShowHeaderLine2
+			y = RecordStore.Product.ShowHeader2
 			If y Then
-				TextSetter.Invoke(lblHeaderLine2, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Defaults.HeaderLine2, StringTable2.GetString(24774)))
+				TextSetter.Invoke(lblHeaderLine2, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Product.HeaderLine2, StringTable2.GetString(24774)))
 				Holder0452.Invoke(lblHeaderLine2, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(201208)))
 			End If
-			y = RecordStore.Defaults.ShowBalance
+			y = RecordStore.Product.ShowBalance
 			If y Then
 				' The balance needs both the default setting and the form's own check box.
 				x = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowBalance)
@@ -119,7 +119,7 @@ Partial Public Class arReceiptA405
 		End If
 		' The footer, receipt number caption and notes are set on both paths, including the
 		' blanked one.
-		TextSetter.Invoke(lblFooter, DayHolder.Invoke("", RecordStore.Defaults.FooterText))
+		TextSetter.Invoke(lblFooter, DayHolder.Invoke("", RecordStore.Product.FooterText))
 		paymentType = ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._paymentTypeComboBox)
 		' Only the caption changes with the payment type; the receipt number printed after it
 		' is the same.
@@ -129,7 +129,7 @@ Partial Public Class arReceiptA405
 		Else
 			TextSetter.Invoke(lblReceiptNumber, InstanceHolder095.Invoke(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), StringTable2.GetString(10647)))
 		End If
-		ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Defaults.NotesText)))
+		ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Product.Notes)))
 	End Sub
 
 End Class

@@ -103,14 +103,14 @@ Partial Public Class arReceiptA405
         ' chkPrintLogo is consulted only when that test passes. When it fails, or the box is
         ' unchecked, the picture falls back to the image at key 295691 and then to
         ' LogoImageHolder.LogoImage.
-        blnCondition = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
+        blnCondition = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim blnResult As Boolean
         If blnCondition Then
             blnResult = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If blnResult Then
                 ' The image is loaded from the same joined path that was tested just above. Only
                 ' this path calls AssetHolder2; the two fallbacks call RouteHolder instead.
-                InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
+                InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(201280) <> 0)
                 AssetHolder2.Invoke(Me.picLogo)
             Else
@@ -150,7 +150,7 @@ Partial Public Class arReceiptA405
         End If
         ' txtCompanyName is built either from a parts array that includes BranchName, or from
         ' CompanyName alone, depending on this BranchName comparison.
-        blnResult = (If(SlotHolder106.Call(RecordStore.Product.BranchName, "", ResourceReader.ReadInt32(201332) <> 0) = ResourceReader.ReadInt32(201336), 1, 0) = ResourceReader.ReadInt32(201340))
+        blnResult = (If(SlotHolder106.Call(RecordStore.Product.Branch, "", ResourceReader.ReadInt32(201332) <> 0) = ResourceReader.ReadInt32(201336), 1, 0) = ResourceReader.ReadInt32(201340))
         If blnResult Then
             ' The array length and every index come from read values. An index at or beyond the
             ' length throws IndexOutOfRangeException, and any slot not written stays Nothing when
@@ -159,7 +159,7 @@ Partial Public Class arReceiptA405
             parts(ResourceReader.ReadInt32(201348)) = ""
             parts(ResourceReader.ReadInt32(201352)) = SelfHolder042.Call(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(201356)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(201360)) = RecordStore.Product.BranchName
+            parts(ResourceReader.ReadInt32(201360)) = RecordStore.Product.Branch
             parts(ResourceReader.ReadInt32(201364)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(Me.txtCompanyName, SharedHolder031.Call(parts))
         Else
@@ -168,7 +168,7 @@ Partial Public Class arReceiptA405
         strPhoneFax = String.Empty
         ' SingleLineAddress is tested again at the address block and at the tax-number line. Each
         ' test picks the label and separator keys for that layout, so all three must agree.
-        blnResult = (If(RecordStore.Product.SingleLineAddress, 1, 0) = ResourceReader.ReadInt32(201368))
+        blnResult = (If(RecordStore.Product.Address, 1, 0) = ResourceReader.ReadInt32(201368))
         If blnResult Then
             ' There are four outcomes: both phone and fax, phone only, fax only, or neither. When
             ' neither matches, strPhoneFax stays String.Empty and the address block still gets an
@@ -222,7 +222,7 @@ Partial Public Class arReceiptA405
                 End If
             End If
         End If
-        blnResult = (If(RecordStore.Product.SingleLineAddress, 1, 0) = ResourceReader.ReadInt32(201564))
+        blnResult = (If(RecordStore.Product.Address, 1, 0) = ResourceReader.ReadInt32(201564))
         If blnResult Then
             ' Within the single-line layout, the City comparison picks between two separator sets.
             ' Street is passed raw in one array and through SelfHolder042 in the other.
@@ -232,11 +232,11 @@ Partial Public Class arReceiptA405
                 parts(ResourceReader.ReadInt32(201580)) = ""
                 parts(ResourceReader.ReadInt32(201584)) = RecordStore.Product.Street
                 parts(ResourceReader.ReadInt32(201588)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(201592)) = SelfHolder042.Call(RecordStore.Product.District)
+                parts(ResourceReader.ReadInt32(201592)) = SelfHolder042.Call(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(201596)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(201600)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(201604)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(201608)) = SelfHolder042.Call(RecordStore.Product.Province)
+                parts(ResourceReader.ReadInt32(201608)) = SelfHolder042.Call(RecordStore.Product.Provincia)
                 parts(ResourceReader.ReadInt32(201612)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(201616)) = strPhoneFax
                 ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, SharedHolder031.Call(parts))
@@ -245,11 +245,11 @@ Partial Public Class arReceiptA405
                 parts(ResourceReader.ReadInt32(201624)) = ""
                 parts(ResourceReader.ReadInt32(201628)) = SelfHolder042.Call(RecordStore.Product.Street)
                 parts(ResourceReader.ReadInt32(201632)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(201636)) = SelfHolder042.Call(RecordStore.Product.District)
+                parts(ResourceReader.ReadInt32(201636)) = SelfHolder042.Call(RecordStore.Product.Area)
                 parts(ResourceReader.ReadInt32(201640)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(201644)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(201648)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(201652)) = SelfHolder042.Call(RecordStore.Product.Province)
+                parts(ResourceReader.ReadInt32(201652)) = SelfHolder042.Call(RecordStore.Product.Provincia)
                 parts(ResourceReader.ReadInt32(201656)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(201660)) = strPhoneFax
                 ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, SharedHolder031.Call(parts))
@@ -259,11 +259,11 @@ Partial Public Class arReceiptA405
             parts(ResourceReader.ReadInt32(201668)) = ""
             parts(ResourceReader.ReadInt32(201672)) = RecordStore.Product.Street
             parts(ResourceReader.ReadInt32(201676)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(201680)) = SelfHolder042.Call(RecordStore.Product.District)
+            parts(ResourceReader.ReadInt32(201680)) = SelfHolder042.Call(RecordStore.Product.Area)
             parts(ResourceReader.ReadInt32(201684)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(201688)) = SelfHolder042.Call(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(201692)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(201696)) = SelfHolder042.Call(RecordStore.Product.Province)
+            parts(ResourceReader.ReadInt32(201696)) = SelfHolder042.Call(RecordStore.Product.Provincia)
             parts(ResourceReader.ReadInt32(201700)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(201704)) = strPhoneFax
             ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, SharedHolder031.Call(parts))
@@ -281,7 +281,7 @@ Partial Public Class arReceiptA405
         ' both appends read its text back through TextConverter. If this line moves after them,
         ' the address block gets the old or empty tax number.
         ProtectedSelfHolder040.Invoke(Me.txtTaxNumber, DayHolder.Call("", RecordStore.Product.TaxNumber))
-        blnResult = (If(RecordStore.Product.SingleLineAddress, 1, 0) = ResourceReader.ReadInt32(201732))
+        blnResult = (If(RecordStore.Product.Address, 1, 0) = ResourceReader.ReadInt32(201732))
         If blnResult Then
             ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, InstanceHolder095.Call(TextConverter.Invoke(Me.txtAddressBlock), StringTable2.GetString(326298), SlotHolder070.Invoke(TextConverter.Invoke(Me.txtTaxNumber))))
         Else

@@ -144,10 +144,10 @@ Partial Public Class arReceiptA406
         End If
         ' The branch name is wrapped between two table strings after the company name.
         ' Otherwise the company name appears alone.
-        If (RecordStore.Product.BranchName = "") = (ResourceReader.ReadInt32(204812) <> 0) Then
+        If (RecordStore.Product.Branch = "") = (ResourceReader.ReadInt32(204812) <> 0) Then
             ' The leading empty string makes the result a String even when the first value is
             ' Nothing. The same pattern is used in the assignments below.
-            Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName) & StringTable2.GetString(344) & RecordStore.Product.BranchName & StringTable2.GetString(24774)
+            Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName) & StringTable2.GetString(344) & RecordStore.Product.Branch & StringTable2.GetString(24774)
         Else
             Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName)
         End If
@@ -186,13 +186,13 @@ Partial Public Class arReceiptA406
         If RecordStore.Product.IsBilingual = (ResourceReader.ReadInt32(205036) <> 0) Then
             ' The district value selects a different separator pattern between the address
             ' parts.
-            If SelfHolder042.Execute(RecordStore.Product.District) = StringTable2.GetString(109006) Then
-                Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69591) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
+            If SelfHolder042.Execute(RecordStore.Product.Area) = StringTable2.GetString(109006) Then
+                Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69591) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
             Else
-                Me.txtAddress.Text = "" & SelfHolder042.Execute(RecordStore.Product.Street) & StringTable2.GetString(69574) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69581) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
+                Me.txtAddress.Text = "" & SelfHolder042.Execute(RecordStore.Product.Street) & StringTable2.GetString(69574) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69581) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
             End If
         Else
-            Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
+            Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
         End If
 
         ' The phone and fax line is added only under this condition. Otherwise the address
@@ -200,7 +200,7 @@ Partial Public Class arReceiptA406
         If ((RecordStore.Product.Phone = "") = (ResourceReader.ReadInt32(205188) <> 0)) Or ((RecordStore.Product.Fax = "") = (ResourceReader.ReadInt32(205200) <> 0)) Then
             Me.txtAddress.Text = Me.txtAddress.Text & StringTable2.GetString(130359) & strDay1
         End If
-        Me.txtCompanyTaxCode.Text = "" & RecordStore.Product.TaxCode
+        Me.txtCompanyTaxCode.Text = "" & RecordStore.Product.TaxNumber
         ' Keeps the entry form in a local so the remaining reads stay short.
         frm = ReportContext.ActiveDocument.InvoiceDetail
         Me.txtInvoiceNo.Text = SelfHolder042.Execute(frm._invoiceIdTextBox.Text)

@@ -112,11 +112,11 @@ Partial Public Class arReceiptA407
                     txtTotalLetras.Text = ""
                 End If
 
-                If RecordStore.Product.ImprimirLogo Then
+                If RecordStore.Product.ShowLogo Then
                     ' The logo path is the folder value joined directly to the file name. No
                     ' separator is added, so one value must supply it.
-                    If File.Exists(DatabaseModule.MessageText & RecordStore.Product.ArchivoLogo) Then
-                        picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.ArchivoLogo)
+                    If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
+                        picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                         picLogo.Visible = ResourceReader.ReadInt32(208296) <> 0
                     Else
                         picLogo.Visible = ResourceReader.ReadInt32(208300) <> 0
@@ -127,9 +127,9 @@ Partial Public Class arReceiptA407
 
                 ' The legend text and its font are set only on this path. Otherwise lblLeyenda
                 ' keeps its designer settings.
-                If RecordStore.Product.MostrarLeyenda Then
-                    If If(StrComp(Trim(RecordStore.Product.Leyenda), "", If(ResourceReader.ReadInt32(208308) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208312), 1, 0) = ResourceReader.ReadInt32(208316) Then
-                        lblLeyenda.Text = StringTable2.GetString(303845) & RecordStore.Product.Leyenda & StringTable2.GetString(24774)
+                If RecordStore.Product.ShowLegend Then
+                    If If(StrComp(Trim(RecordStore.Product.LegendText), "", If(ResourceReader.ReadInt32(208308) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208312), 1, 0) = ResourceReader.ReadInt32(208316) Then
+                        lblLeyenda.Text = StringTable2.GetString(303845) & RecordStore.Product.LegendText & StringTable2.GetString(24774)
                         lblLeyenda.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(208320))
                     End If
                 End If
@@ -144,7 +144,7 @@ Partial Public Class arReceiptA407
         ' From here on the code runs in both branches, so the company, document number and
         ' addresses are filled even when the amounts were cleared. Concatenating with "" turns
         ' Nothing into an empty string.
-        lblEmpresa.Text = "" & RecordStore.Product.NombreEmpresa
+        lblEmpresa.Text = "" & RecordStore.Product.CompanyName
 
         Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex
             Case ResourceReader.ReadInt32(208328)
@@ -153,13 +153,13 @@ Partial Public Class arReceiptA407
                 lblNumeroDocumento.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtNumeroDocumento.Text & StringTable2.GetString(10647)
         End Select
 
-        txtDireccionMatriz.Text = "" & Trim(RecordStore.Product.DireccionMatriz)
+        txtDireccionMatriz.Text = "" & Trim(RecordStore.Product.Address)
 
         ' In the other case the head-office address is printed in the branch field.
         If If(StrComp(RecordStore.Product.DireccionSucursal, "", If(ResourceReader.ReadInt32(208332) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208336), 1, 0) = ResourceReader.ReadInt32(208340) Then
             txtDireccionSucursal.Text = "" & Trim(RecordStore.Product.DireccionSucursal)
         Else
-            txtDireccionSucursal.Text = "" & Trim(RecordStore.Product.DireccionMatriz)
+            txtDireccionSucursal.Text = "" & Trim(RecordStore.Product.Address)
         End If
     End Sub
 

@@ -73,13 +73,13 @@ Partial Public Class arReceiptA408
                 Support.ProtectedSelfHolder040.Invoke(Me.txtChequeNo, "")
             End If
 
-            bCheck = Support.RecordStore.Defaults.PrintLogo
+            bCheck = Support.RecordStore.Product.ShowLogo
             If bCheck Then
                 ' The picture is loaded only when the check on the combined logo path succeeds;
                 ' otherwise only the picture's flag is set.
-                bResult = Support.SlotHolder115.Execute(Support.DayHolder.Execute(Support.DatabaseModule.MessageText, Support.RecordStore.Defaults.LogoFileName))
+                bResult = Support.SlotHolder115.Execute(Support.DayHolder.Execute(Support.DatabaseModule.MessageText, Support.RecordStore.Product.LogoFile))
                 If bResult Then
-                    Support.InstanceHolder113.Invoke(Me.picLogo, Support.SelfHolder013.Execute(Support.DayHolder.Execute(Support.DatabaseModule.MessageText, Support.RecordStore.Defaults.LogoFileName)))
+                    Support.InstanceHolder113.Invoke(Me.picLogo, Support.SelfHolder013.Execute(Support.DayHolder.Execute(Support.DatabaseModule.MessageText, Support.RecordStore.Product.LogoFile)))
                     Support.Holder009.Invoke(Me.picLogo, Support.ResourceReader.ReadInt32(211440) <> 0)
                 Else
                     Support.Holder009.Invoke(Me.picLogo, Support.ResourceReader.ReadInt32(211444) <> 0)
@@ -88,27 +88,27 @@ Partial Public Class arReceiptA408
                 Support.Holder009.Invoke(Me.picLogo, Support.ResourceReader.ReadInt32(211448) <> 0)
             End If
 
-            bResult = Support.RecordStore.Defaults.PrintHeaderNote
+            bResult = Support.RecordStore.Product.ShowHeaderNote
             If bResult Then
                 ' The note text and font are applied only when the note passes this check;
                 ' otherwise the label keeps its design-time content.
-                bCheck = If(Support.SlotHolder106.Execute(Support.SelfHolder042.Execute(Support.RecordStore.Defaults.HeaderNote), "", Support.ResourceReader.ReadInt32(211452) <> 0) = Support.ResourceReader.ReadInt32(211456), 1, 0) = Support.ResourceReader.ReadInt32(211460)
+                bCheck = If(Support.SlotHolder106.Execute(Support.SelfHolder042.Execute(Support.RecordStore.Product.HeaderNote), "", Support.ResourceReader.ReadInt32(211452) <> 0) = Support.ResourceReader.ReadInt32(211456), 1, 0) = Support.ResourceReader.ReadInt32(211460)
                 If bCheck Then
-                    Support.TextSetter.Invoke(Me.lblHeaderNote, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(303845), Support.RecordStore.Defaults.HeaderNote, Support.StringTable2.GetString(24774)))
+                    Support.TextSetter.Invoke(Me.lblHeaderNote, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(303845), Support.RecordStore.Product.HeaderNote, Support.StringTable2.GetString(24774)))
                     Support.Holder0452.Invoke(Me.lblHeaderNote, Support.SharedHolder015.Execute(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(211464)))
                 End If
             End If
 
-            bResult = Support.RecordStore.Defaults.PrintFooterNote
+            bResult = Support.RecordStore.Product.ShowFooterNote
             If bResult Then
-                Support.TextSetter.Invoke(Me.lblFooterNote, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(303845), Support.RecordStore.Defaults.FooterNote, Support.StringTable2.GetString(24774)))
+                Support.TextSetter.Invoke(Me.lblFooterNote, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(303845), Support.RecordStore.Product.FooterText, Support.StringTable2.GetString(24774)))
                 Support.Holder0452.Invoke(Me.lblFooterNote, Support.SharedHolder015.Execute(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(211468)))
             End If
 
             rptFrmPayment = Support.InvoiceDetailFormHolder.Form
         End If
 
-        Support.TextSetter.Invoke(Me.lblCompanyName, Support.DayHolder.Execute("", Support.RecordStore.Defaults.CompanyName))
+        Support.TextSetter.Invoke(Me.lblCompanyName, Support.DayHolder.Execute("", Support.RecordStore.Product.CompanyName))
         ' Receipt type is read again from the current form, so this part also runs when the
         ' amounts were blanked.
         ARDetailFuncID = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
@@ -118,7 +118,7 @@ Partial Public Class arReceiptA408
         Else
             Support.TextSetter.Invoke(Me.lblReceivedFrom, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox), Support.StringTable2.GetString(10647)))
         End If
-        Support.ProtectedSelfHolder040.Invoke(Me.txtRemarks, Support.DayHolder.Execute("", Support.SelfHolder042.Execute(Support.RecordStore.Defaults.ReceiptRemarks)))
+        Support.ProtectedSelfHolder040.Invoke(Me.txtRemarks, Support.DayHolder.Execute("", Support.SelfHolder042.Execute(Support.RecordStore.Product.ReceiptNotes)))
         Support.TextSetter.Invoke(Me.lblCustomerName, Support.InstanceHolder095.Execute(Support.StringTable2.GetString(326240), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox), Support.StringTable2.GetString(10647)))
 
     End Sub

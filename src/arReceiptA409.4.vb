@@ -123,7 +123,7 @@ Partial Public Class arReceiptA409
                 Support.ProtectedSelfHolder040.Invoke(txtAmount, Support.Holder045.Invoke(oForm.txtEmptyValue))
                 Support.ProtectedSelfHolder040.Invoke(txtAmountInWords, "")
             End If
-            bFlag = Support.RecordStore.Defaults.ShowLogo
+            bFlag = Support.RecordStore.Product.ShowLogo
             If bFlag Then
                 ' The logo path is the base text joined to the configured file name. The picture
                 ' is loaded only when the test on that combined path passes, and is otherwise
@@ -141,14 +141,14 @@ Partial Public Class arReceiptA409
             ' The stamp visibility is set from a constant on every filled render, whatever the
             ' settings say.
             Support.Holder009.Invoke(picStamp, Support.ConstantTable.ReadInt32(215544) <> 0)
-            bCheck = Support.RecordStore.Defaults.ShowHeaderNote
+            bCheck = Support.RecordStore.Product.ShowHeaderNote
             If bCheck Then
                 ' The header note is shown and restyled only when the setting is on and the
                 ' trimmed note passes the empty-string comparison. Otherwise the label keeps its
                 ' designed text and font.
-                bFlag = If(Support.SlotHolder106.Apply(Support.SelfHolder042.Apply(Support.RecordStore.Defaults.HeaderNote), "", Support.ConstantTable.ReadInt32(215548) <> 0) = Support.ConstantTable.ReadInt32(215552), 1, 0) = Support.ConstantTable.ReadInt32(215556)
+                bFlag = If(Support.SlotHolder106.Apply(Support.SelfHolder042.Apply(Support.RecordStore.Product.HeaderNote), "", Support.ConstantTable.ReadInt32(215548) <> 0) = Support.ConstantTable.ReadInt32(215552), 1, 0) = Support.ConstantTable.ReadInt32(215556)
                 If bFlag Then
-                    Support.TextSetter.Invoke(lblHeaderNote, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(303845), Support.RecordStore.Defaults.HeaderNote, Support.StringTable2.GetString(24774)))
+                    Support.TextSetter.Invoke(lblHeaderNote, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(303845), Support.RecordStore.Product.HeaderNote, Support.StringTable2.GetString(24774)))
                     Support.Holder0452.Invoke(lblHeaderNote, Support.SharedHolder015.Apply(Support.StringTable2.GetString(295511), Support.ConstantTable.ReadSingle(215560)))
                 End If
             End If
@@ -163,7 +163,7 @@ Partial Public Class arReceiptA409
             Support.TextSetter.Invoke(lblBalance, Support.SlotHolder026.Apply(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtBalance), Support.StringTable2.GetString(22572)))
             Support.Holder0452.Invoke(lblBalance, Support.SharedHolder015.Apply(Support.StringTable2.GetString(295511), Support.ConstantTable.ReadSingle(215564)))
         End If
-        Support.TextSetter.Invoke(lblCompanyName, Support.DayHolder.Apply("", Support.RecordStore.Defaults.CompanyName))
+        Support.TextSetter.Invoke(lblCompanyName, Support.DayHolder.Apply("", Support.RecordStore.Product.CompanyName))
         nDocumentType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
         ' The document type selects which table prefix goes before the document number.
         bCheck = nDocumentType = Support.ConstantTable.ReadInt32(215568)
@@ -172,14 +172,14 @@ Partial Public Class arReceiptA409
         Else
             Support.TextSetter.Invoke(lblDocument, Support.InstanceHolder095.Apply(Support.StringTable2.GetString(295544), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox), Support.StringTable2.GetString(10647)))
         End If
-        Support.ProtectedSelfHolder040.Invoke(txtFooter1, Support.DayHolder.Apply("", Support.SelfHolder042.Apply(Support.RecordStore.Defaults.FooterLine1)))
+        Support.ProtectedSelfHolder040.Invoke(txtFooter1, Support.DayHolder.Apply("", Support.SelfHolder042.Apply(Support.RecordStore.Product.FooterLine1)))
         ' When the second footer line fails the empty-string comparison, the first footer line is
         ' printed again in its place.
-        bCheck = If(Support.SlotHolder106.Apply(Support.RecordStore.Defaults.FooterLine2, "", Support.ConstantTable.ReadInt32(215572) <> 0) = Support.ConstantTable.ReadInt32(215576), 1, 0) = Support.ConstantTable.ReadInt32(215580)
+        bCheck = If(Support.SlotHolder106.Apply(Support.RecordStore.Product.FooterLine2, "", Support.ConstantTable.ReadInt32(215572) <> 0) = Support.ConstantTable.ReadInt32(215576), 1, 0) = Support.ConstantTable.ReadInt32(215580)
         If bCheck Then
-            Support.ProtectedSelfHolder040.Invoke(txtFooter2, Support.DayHolder.Apply("", Support.SelfHolder042.Apply(Support.RecordStore.Defaults.FooterLine2)))
+            Support.ProtectedSelfHolder040.Invoke(txtFooter2, Support.DayHolder.Apply("", Support.SelfHolder042.Apply(Support.RecordStore.Product.FooterLine2)))
         Else
-            Support.ProtectedSelfHolder040.Invoke(txtFooter2, Support.DayHolder.Apply("", Support.SelfHolder042.Apply(Support.RecordStore.Defaults.FooterLine1)))
+            Support.ProtectedSelfHolder040.Invoke(txtFooter2, Support.DayHolder.Apply("", Support.SelfHolder042.Apply(Support.RecordStore.Product.FooterLine1)))
         End If
     End Sub
 End Class

@@ -128,22 +128,22 @@ Partial Public Class arReceiptA409
         Dim phoneText As String = String.Empty
         ' Phone text can take three shapes: both numbers, telephone only, or fax only. In any
         ' other case phoneText stays empty.
-        If If(RecordStore.Product.UseLocalLanguage, 1, 0) = ResourceReader.ReadInt32(215732) Then
+        If If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(215732) Then
             ' Both sides of each And are evaluated, and each side compares a 0/1 emptiness
             ' flag with a stored integer.
-            If If(RecordStore.Product.Telephone = "", 1, 0) = ResourceReader.ReadInt32(215744) And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215756) Then
-                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Telephone & StringTable2.GetString(295725) & RecordStore.Product.Fax
-            ElseIf If(RecordStore.Product.Telephone = "", 1, 0) = ResourceReader.ReadInt32(215768) And RecordStore.Product.Fax = "" Then
-                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Telephone
-            ElseIf RecordStore.Product.Telephone = "" And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215796) Then
+            If If(RecordStore.Product.Phone = "", 1, 0) = ResourceReader.ReadInt32(215744) And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215756) Then
+                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Phone & StringTable2.GetString(295725) & RecordStore.Product.Fax
+            ElseIf If(RecordStore.Product.Phone = "", 1, 0) = ResourceReader.ReadInt32(215768) And RecordStore.Product.Fax = "" Then
+                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Phone
+            ElseIf RecordStore.Product.Phone = "" And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215796) Then
                 phoneText = StringTable2.GetString(295746) & RecordStore.Product.Fax
             End If
         Else
-            If If(RecordStore.Product.Telephone = "", 1, 0) = ResourceReader.ReadInt32(215808) And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215820) Then
-                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Telephone & StringTable2.GetString(295780) & RecordStore.Product.Fax
-            ElseIf If(RecordStore.Product.Telephone = "", 1, 0) = ResourceReader.ReadInt32(215832) And RecordStore.Product.Fax = "" Then
-                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Telephone
-            ElseIf RecordStore.Product.Telephone = "" And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215860) Then
+            If If(RecordStore.Product.Phone = "", 1, 0) = ResourceReader.ReadInt32(215808) And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215820) Then
+                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Phone & StringTable2.GetString(295780) & RecordStore.Product.Fax
+            ElseIf If(RecordStore.Product.Phone = "", 1, 0) = ResourceReader.ReadInt32(215832) And RecordStore.Product.Fax = "" Then
+                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Phone
+            ElseIf RecordStore.Product.Phone = "" And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215860) Then
                 phoneText = StringTable2.GetString(295797) & RecordStore.Product.Fax
             End If
         End If
@@ -161,17 +161,17 @@ Partial Public Class arReceiptA409
         End If
 
         '//============ Set Company Address =============
-        If If(RecordStore.Product.UseLocalLanguage, 1, 0) = ResourceReader.ReadInt32(215928) Then
+        If If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(215928) Then
             ' The address is built with one set of separators when the province equals one
             ' stored value, and another set otherwise. Both variants always append the
             ' separator and phoneText, even when phoneText is empty.
-            If Trim(RecordStore.Product.Province) = StringTable2.GetString(109006) Then
-                TextAddress.Text = "" & RecordStore.Product.Address & StringTable2.GetString(69591) & Trim(RecordStore.Product.District) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Province) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostCode) & StringTable2.GetString(130359) & phoneText
+            If Trim(RecordStore.Product.Provincia) = StringTable2.GetString(109006) Then
+                TextAddress.Text = "" & RecordStore.Product.Address & StringTable2.GetString(69591) & Trim(RecordStore.Product.Area) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
             Else
-                TextAddress.Text = "" & Trim(RecordStore.Product.Address) & StringTable2.GetString(69574) & Trim(RecordStore.Product.District) & StringTable2.GetString(69581) & Trim(RecordStore.Product.Province) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostCode) & StringTable2.GetString(130359) & phoneText
+                TextAddress.Text = "" & Trim(RecordStore.Product.Address) & StringTable2.GetString(69574) & Trim(RecordStore.Product.Area) & StringTable2.GetString(69581) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
             End If
         Else
-            TextAddress.Text = "" & RecordStore.Product.Address & StringTable2.GetString(69588) & Trim(RecordStore.Product.District) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Province) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostCode) & StringTable2.GetString(130359) & phoneText
+            TextAddress.Text = "" & RecordStore.Product.Address & StringTable2.GetString(69588) & Trim(RecordStore.Product.Area) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
         End If
 
         ' The web line is appended when either emptiness test matches, because Or is used
@@ -181,7 +181,7 @@ Partial Public Class arReceiptA409
         End If
         ' Concatenating with "" turns a Nothing tax number into an empty string. The same
         ' pattern guards the fields below.
-        TextTaxId.Text = "" & RecordStore.Product.TaxId
+        TextTaxId.Text = "" & RecordStore.Product.TaxNumber
 
         '//============ Set Document Detail =============
         With frmInvoiceDetail

@@ -211,13 +211,20 @@ Partial Public Class arReceiptA409
     Friend WithEvents TextDueDate As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TextNote As DataDynamics.ActiveReports.TextBox
     Friend WithEvents TextTaxId As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblAccount As DataDynamics.ActiveReports.Label
     Friend WithEvents lblBalance As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblBank As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCompanyName As DataDynamics.ActiveReports.Label
     Friend WithEvents lblCustomer As DataDynamics.ActiveReports.Label
     Friend WithEvents lblDocument As DataDynamics.ActiveReports.Label
     Friend WithEvents lblHeaderNote As DataDynamics.ActiveReports.Label
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents picStamp As DataDynamics.ActiveReports.Picture
+    Friend WithEvents shpMethod1 As DataDynamics.ActiveReports.Shape
+    Friend WithEvents shpMethod2 As DataDynamics.ActiveReports.Shape
+    Friend WithEvents shpMethod3 As DataDynamics.ActiveReports.Shape
+    Friend WithEvents shpMethod4 As DataDynamics.ActiveReports.Shape
+    Friend WithEvents txtAccount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtDescription As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtFooter1 As DataDynamics.ActiveReports.TextBox
@@ -305,13 +312,20 @@ Partial Public Class arReceiptA409
         Me.txtDiscount = New DataDynamics.ActiveReports.TextBox()
         Me.txtBank = New DataDynamics.ActiveReports.TextBox()
         Me.txtDate = New DataDynamics.ActiveReports.TextBox()
+        Me.lblAccount = New DataDynamics.ActiveReports.Label()
         Me.lblBalance = New DataDynamics.ActiveReports.Label()
+        Me.lblBank = New DataDynamics.ActiveReports.Label()
         Me.lblCompanyName = New DataDynamics.ActiveReports.Label()
         Me.lblCustomer = New DataDynamics.ActiveReports.Label()
         Me.lblDocument = New DataDynamics.ActiveReports.Label()
         Me.lblHeaderNote = New DataDynamics.ActiveReports.Label()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
         Me.picStamp = New DataDynamics.ActiveReports.Picture()
+        Me.shpMethod1 = New DataDynamics.ActiveReports.Shape()
+        Me.shpMethod2 = New DataDynamics.ActiveReports.Shape()
+        Me.shpMethod3 = New DataDynamics.ActiveReports.Shape()
+        Me.shpMethod4 = New DataDynamics.ActiveReports.Shape()
+        Me.txtAccount = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmountInWords = New DataDynamics.ActiveReports.TextBox()
         Me.txtFooter1 = New DataDynamics.ActiveReports.TextBox()
         Me.txtFooter2 = New DataDynamics.ActiveReports.TextBox()
@@ -656,8 +670,8 @@ Partial Public Class arReceiptA409
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtBank, Me.txtDate, Me.lblBalance, Me.lblCompanyName, Me.lblCustomer, Me.lblDocument, Me.lblHeaderNote, Me.picLogo, Me.picStamp, Me.txtAmountInWords, Me.txtFooter1, Me.txtFooter2, Me.txtInvoiceNo, Me.txtNet, Me.txtRemarks, Me.txtTax1, Me.txtTax2, Me.txtTotal})
-        Me.PageFooter1.Height = 1.59!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtBank, Me.txtDate, Me.lblAccount, Me.lblBalance, Me.lblBank, Me.lblCompanyName, Me.lblCustomer, Me.lblDocument, Me.lblHeaderNote, Me.picLogo, Me.picStamp, Me.shpMethod1, Me.shpMethod2, Me.shpMethod3, Me.shpMethod4, Me.txtAccount, Me.txtAmountInWords, Me.txtFooter1, Me.txtFooter2, Me.txtInvoiceNo, Me.txtNet, Me.txtRemarks, Me.txtTax1, Me.txtTax2, Me.txtTotal})
+        Me.PageFooter1.Height = 2.03!
         Me.PageFooter1.Name = "PageFooter1"
         Me.txtDiscount.Name = "txtDiscount"
         Me.txtDiscount.Left = 0.00!
@@ -674,84 +688,119 @@ Partial Public Class arReceiptA409
         Me.txtDate.Top = 0.00!
         Me.txtDate.Width = 2.40!
         Me.txtDate.Height = 0.2!
+        Me.lblAccount.Name = "lblAccount"
+        Me.lblAccount.Left = 0.00!
+        Me.lblAccount.Top = 0.22!
+        Me.lblAccount.Width = 2.40!
+        Me.lblAccount.Height = 0.2!
         Me.lblBalance.Name = "lblBalance"
-        Me.lblBalance.Left = 0.00!
+        Me.lblBalance.Left = 2.50!
         Me.lblBalance.Top = 0.22!
         Me.lblBalance.Width = 2.40!
         Me.lblBalance.Height = 0.2!
+        Me.lblBank.Name = "lblBank"
+        Me.lblBank.Left = 5.00!
+        Me.lblBank.Top = 0.22!
+        Me.lblBank.Width = 2.40!
+        Me.lblBank.Height = 0.2!
         Me.lblCompanyName.Name = "lblCompanyName"
-        Me.lblCompanyName.Left = 2.50!
-        Me.lblCompanyName.Top = 0.22!
+        Me.lblCompanyName.Left = 0.00!
+        Me.lblCompanyName.Top = 0.44!
         Me.lblCompanyName.Width = 2.40!
         Me.lblCompanyName.Height = 0.2!
         Me.lblCustomer.Name = "lblCustomer"
-        Me.lblCustomer.Left = 5.00!
-        Me.lblCustomer.Top = 0.22!
+        Me.lblCustomer.Left = 2.50!
+        Me.lblCustomer.Top = 0.44!
         Me.lblCustomer.Width = 2.40!
         Me.lblCustomer.Height = 0.2!
         Me.lblDocument.Name = "lblDocument"
-        Me.lblDocument.Left = 0.00!
+        Me.lblDocument.Left = 5.00!
         Me.lblDocument.Top = 0.44!
         Me.lblDocument.Width = 2.40!
         Me.lblDocument.Height = 0.2!
         Me.lblHeaderNote.Name = "lblHeaderNote"
-        Me.lblHeaderNote.Left = 2.50!
-        Me.lblHeaderNote.Top = 0.44!
+        Me.lblHeaderNote.Left = 0.00!
+        Me.lblHeaderNote.Top = 0.66!
         Me.lblHeaderNote.Width = 2.40!
         Me.lblHeaderNote.Height = 0.2!
         Me.picLogo.Name = "picLogo"
-        Me.picLogo.Left = 5.00!
-        Me.picLogo.Top = 0.44!
+        Me.picLogo.Left = 2.50!
+        Me.picLogo.Top = 0.66!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.picStamp.Name = "picStamp"
-        Me.picStamp.Left = 0.00!
+        Me.picStamp.Left = 5.00!
         Me.picStamp.Top = 0.66!
         Me.picStamp.Width = 2.40!
         Me.picStamp.Height = 0.2!
+        Me.shpMethod1.Name = "shpMethod1"
+        Me.shpMethod1.Left = 0.00!
+        Me.shpMethod1.Top = 0.88!
+        Me.shpMethod1.Width = 2.40!
+        Me.shpMethod1.Height = 0.2!
+        Me.shpMethod2.Name = "shpMethod2"
+        Me.shpMethod2.Left = 2.50!
+        Me.shpMethod2.Top = 0.88!
+        Me.shpMethod2.Width = 2.40!
+        Me.shpMethod2.Height = 0.2!
+        Me.shpMethod3.Name = "shpMethod3"
+        Me.shpMethod3.Left = 5.00!
+        Me.shpMethod3.Top = 0.88!
+        Me.shpMethod3.Width = 2.40!
+        Me.shpMethod3.Height = 0.2!
+        Me.shpMethod4.Name = "shpMethod4"
+        Me.shpMethod4.Left = 0.00!
+        Me.shpMethod4.Top = 1.10!
+        Me.shpMethod4.Width = 2.40!
+        Me.shpMethod4.Height = 0.2!
+        Me.txtAccount.Name = "txtAccount"
+        Me.txtAccount.Left = 2.50!
+        Me.txtAccount.Top = 1.10!
+        Me.txtAccount.Width = 2.40!
+        Me.txtAccount.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 2.50!
-        Me.txtAmountInWords.Top = 0.66!
+        Me.txtAmountInWords.Left = 5.00!
+        Me.txtAmountInWords.Top = 1.10!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
         Me.txtFooter1.Name = "txtFooter1"
-        Me.txtFooter1.Left = 5.00!
-        Me.txtFooter1.Top = 0.66!
+        Me.txtFooter1.Left = 0.00!
+        Me.txtFooter1.Top = 1.32!
         Me.txtFooter1.Width = 2.40!
         Me.txtFooter1.Height = 0.2!
         Me.txtFooter2.Name = "txtFooter2"
-        Me.txtFooter2.Left = 0.00!
-        Me.txtFooter2.Top = 0.88!
+        Me.txtFooter2.Left = 2.50!
+        Me.txtFooter2.Top = 1.32!
         Me.txtFooter2.Width = 2.40!
         Me.txtFooter2.Height = 0.2!
         Me.txtInvoiceNo.Name = "txtInvoiceNo"
-        Me.txtInvoiceNo.Left = 2.50!
-        Me.txtInvoiceNo.Top = 0.88!
+        Me.txtInvoiceNo.Left = 5.00!
+        Me.txtInvoiceNo.Top = 1.32!
         Me.txtInvoiceNo.Width = 2.40!
         Me.txtInvoiceNo.Height = 0.2!
         Me.txtNet.Name = "txtNet"
-        Me.txtNet.Left = 5.00!
-        Me.txtNet.Top = 0.88!
+        Me.txtNet.Left = 0.00!
+        Me.txtNet.Top = 1.54!
         Me.txtNet.Width = 2.40!
         Me.txtNet.Height = 0.2!
         Me.txtRemarks.Name = "txtRemarks"
-        Me.txtRemarks.Left = 0.00!
-        Me.txtRemarks.Top = 1.10!
+        Me.txtRemarks.Left = 2.50!
+        Me.txtRemarks.Top = 1.54!
         Me.txtRemarks.Width = 2.40!
         Me.txtRemarks.Height = 0.2!
         Me.txtTax1.Name = "txtTax1"
-        Me.txtTax1.Left = 2.50!
-        Me.txtTax1.Top = 1.10!
+        Me.txtTax1.Left = 5.00!
+        Me.txtTax1.Top = 1.54!
         Me.txtTax1.Width = 2.40!
         Me.txtTax1.Height = 0.2!
         Me.txtTax2.Name = "txtTax2"
-        Me.txtTax2.Left = 5.00!
-        Me.txtTax2.Top = 1.10!
+        Me.txtTax2.Left = 0.00!
+        Me.txtTax2.Top = 1.76!
         Me.txtTax2.Width = 2.40!
         Me.txtTax2.Height = 0.2!
         Me.txtTotal.Name = "txtTotal"
-        Me.txtTotal.Left = 0.00!
-        Me.txtTotal.Top = 1.32!
+        Me.txtTotal.Left = 2.50!
+        Me.txtTotal.Top = 1.76!
         Me.txtTotal.Width = 2.40!
         Me.txtTotal.Height = 0.2!
         Me.Sections.Add(Me.PageHeader1)

@@ -88,12 +88,12 @@ Partial Public Class arReceiptA410
 
         ' When this test fails, the logo checkbox is not consulted. The second logo name is tried,
         ' then LogoImageHolder.LogoImage.
-        condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName))
+        condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim flag As Boolean
         If condition Then
             flag = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
             If flag Then
-                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
+                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(219892) <> 0)
                 AssetHolder2.Apply(picLogo)
             Else
@@ -137,52 +137,52 @@ Partial Public Class arReceiptA410
 
         ' With a legal form present, the company name is composed from the parts array; otherwise
         ' it is the plain name.
-        flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.CompanyLegalForm, "", ResourceReader.ReadInt32(219944) <> 0) = ResourceReader.ReadInt32(219948), 1, 0) = ResourceReader.ReadInt32(219952))
+        flag = (If(SlotHolder106.Invoke(RecordStore.Product.LegalForm, "", ResourceReader.ReadInt32(219944) <> 0) = ResourceReader.ReadInt32(219948), 1, 0) = ResourceReader.ReadInt32(219952))
         If flag Then
             ' The array length and every index are read from resources. Each index must fall below
             ' that length or the assignment throws IndexOutOfRangeException. Any slot not assigned
             ' stays Nothing.
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(219956))
             parts(ResourceReader.ReadInt32(219960)) = ""
-            parts(ResourceReader.ReadInt32(219964)) = SelfHolder042.Invoke(RecordStore.Defaults.CompanyName)
+            parts(ResourceReader.ReadInt32(219964)) = SelfHolder042.Invoke(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(219968)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(219972)) = RecordStore.Defaults.CompanyLegalForm
+            parts(ResourceReader.ReadInt32(219972)) = RecordStore.Product.LegalForm
             parts(ResourceReader.ReadInt32(219976)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Apply(txtCompanyName, SharedHolder031.Invoke(parts))
         Else
-            ProtectedSelfHolder040.Apply(txtCompanyName, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Defaults.CompanyName)))
+            ProtectedSelfHolder040.Apply(txtCompanyName, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Product.CompanyName)))
         End If
 
         ' This stays empty when neither phone nor fax passes its test. Every address layout below
         ' still places it after the separator.
         phoneLine = String.Empty
-        flag = (If(RecordStore.Defaults.IsArabic, 1, 0) = ResourceReader.ReadInt32(219980))
+        flag = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(219980))
         If flag Then
             ' There are three cases: both numbers, phone only, or fax only, each with its own
             ' caption. The Arabic and non-Arabic captions differ.
-            condition = (If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(219984) <> 0) = ResourceReader.ReadInt32(219988), 1, 0) = ResourceReader.ReadInt32(219992)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(219996) <> 0) = ResourceReader.ReadInt32(220000), 1, 0) = ResourceReader.ReadInt32(220004))
+            condition = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(219984) <> 0) = ResourceReader.ReadInt32(219988), 1, 0) = ResourceReader.ReadInt32(219992)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(219996) <> 0) = ResourceReader.ReadInt32(220000), 1, 0) = ResourceReader.ReadInt32(220004))
             If condition Then
-                phoneLine = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone, StringTable2.GetString(295725), RecordStore.Defaults.Fax)
+                phoneLine = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Product.Phone, StringTable2.GetString(295725), RecordStore.Product.Fax)
             Else
-                flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220008) <> 0) = ResourceReader.ReadInt32(220012), 1, 0) = ResourceReader.ReadInt32(220016)) And (SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220020) <> 0) = ResourceReader.ReadInt32(220024))
+                flag = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220008) <> 0) = ResourceReader.ReadInt32(220012), 1, 0) = ResourceReader.ReadInt32(220016)) And (SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220020) <> 0) = ResourceReader.ReadInt32(220024))
                 If flag Then
-                    phoneLine = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone)
+                    phoneLine = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Product.Phone)
                 Else
-                    flag = (SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220028) <> 0) = ResourceReader.ReadInt32(220032)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220036) <> 0) = ResourceReader.ReadInt32(220040), 1, 0) = ResourceReader.ReadInt32(220044))
-                    If flag Then phoneLine = DayHolder.Invoke(StringTable2.GetString(295746), RecordStore.Defaults.Fax)
+                    flag = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220028) <> 0) = ResourceReader.ReadInt32(220032)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220036) <> 0) = ResourceReader.ReadInt32(220040), 1, 0) = ResourceReader.ReadInt32(220044))
+                    If flag Then phoneLine = DayHolder.Invoke(StringTable2.GetString(295746), RecordStore.Product.Fax)
                 End If
             End If
         Else
-            flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220048) <> 0) = ResourceReader.ReadInt32(220052), 1, 0) = ResourceReader.ReadInt32(220056)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220060) <> 0) = ResourceReader.ReadInt32(220064), 1, 0) = ResourceReader.ReadInt32(220068))
+            flag = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220048) <> 0) = ResourceReader.ReadInt32(220052), 1, 0) = ResourceReader.ReadInt32(220056)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220060) <> 0) = ResourceReader.ReadInt32(220064), 1, 0) = ResourceReader.ReadInt32(220068))
             If flag Then
-                phoneLine = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone, StringTable2.GetString(295780), RecordStore.Defaults.Fax)
+                phoneLine = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone, StringTable2.GetString(295780), RecordStore.Product.Fax)
             Else
-                flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220072) <> 0) = ResourceReader.ReadInt32(220076), 1, 0) = ResourceReader.ReadInt32(220080)) And (SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220084) <> 0) = ResourceReader.ReadInt32(220088))
+                flag = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220072) <> 0) = ResourceReader.ReadInt32(220076), 1, 0) = ResourceReader.ReadInt32(220080)) And (SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220084) <> 0) = ResourceReader.ReadInt32(220088))
                 If flag Then
-                    phoneLine = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone)
+                    phoneLine = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone)
                 Else
-                    flag = (SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220092) <> 0) = ResourceReader.ReadInt32(220096)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220100) <> 0) = ResourceReader.ReadInt32(220104), 1, 0) = ResourceReader.ReadInt32(220108))
-                    If flag Then phoneLine = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Defaults.Fax)
+                    flag = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220092) <> 0) = ResourceReader.ReadInt32(220096)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220100) <> 0) = ResourceReader.ReadInt32(220104), 1, 0) = ResourceReader.ReadInt32(220108))
+                    If flag Then phoneLine = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Product.Fax)
                 End If
             End If
         End If
@@ -190,47 +190,47 @@ Partial Public Class arReceiptA410
         ' This follows the phone line pattern: both values joined by the separator, or only the
         ' one that passes its test. If neither passes, it stays empty.
         webLine = String.Empty
-        flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(220112) <> 0) = ResourceReader.ReadInt32(220116), 1, 0) = ResourceReader.ReadInt32(220120)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(220124) <> 0) = ResourceReader.ReadInt32(220128), 1, 0) = ResourceReader.ReadInt32(220132))
+        flag = (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(220112) <> 0) = ResourceReader.ReadInt32(220116), 1, 0) = ResourceReader.ReadInt32(220120)) And (If(SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(220124) <> 0) = ResourceReader.ReadInt32(220128), 1, 0) = ResourceReader.ReadInt32(220132))
         If flag Then
-            webLine = SharedHolder138.Invoke("", RecordStore.Defaults.Email, StringTable2.GetString(130359), RecordStore.Defaults.Website)
+            webLine = SharedHolder138.Invoke("", RecordStore.Product.Email, StringTable2.GetString(130359), RecordStore.Product.Website)
         Else
-            flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(220136) <> 0) = ResourceReader.ReadInt32(220140), 1, 0) = ResourceReader.ReadInt32(220144)) And (SlotHolder106.Invoke(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(220148) <> 0) = ResourceReader.ReadInt32(220152))
+            flag = (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(220136) <> 0) = ResourceReader.ReadInt32(220140), 1, 0) = ResourceReader.ReadInt32(220144)) And (SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(220148) <> 0) = ResourceReader.ReadInt32(220152))
             If flag Then
-                webLine = DayHolder.Invoke("", RecordStore.Defaults.Email)
+                webLine = DayHolder.Invoke("", RecordStore.Product.Email)
             Else
-                flag = (SlotHolder106.Invoke(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(220156) <> 0) = ResourceReader.ReadInt32(220160)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(220164) <> 0) = ResourceReader.ReadInt32(220168), 1, 0) = ResourceReader.ReadInt32(220172))
-                If flag Then webLine = DayHolder.Invoke("", RecordStore.Defaults.Website)
+                flag = (SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(220156) <> 0) = ResourceReader.ReadInt32(220160)) And (If(SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(220164) <> 0) = ResourceReader.ReadInt32(220168), 1, 0) = ResourceReader.ReadInt32(220172))
+                If flag Then webLine = DayHolder.Invoke("", RecordStore.Product.Website)
             End If
         End If
 
         ' The Arabic layout has two forms, chosen by the zip code test; the other layout has a
         ' single fixed form. All three end with the separator and phoneLine.
-        flag = (If(RecordStore.Defaults.IsArabic, 1, 0) = ResourceReader.ReadInt32(220176))
+        flag = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(220176))
         If flag Then
-            condition = SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Defaults.ZipCode), StringTable2.GetString(109006), ResourceReader.ReadInt32(220180) <> 0) = ResourceReader.ReadInt32(220184)
+            condition = SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.PostalCode), StringTable2.GetString(109006), ResourceReader.ReadInt32(220180) <> 0) = ResourceReader.ReadInt32(220184)
             If condition Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(220188))
                 parts(ResourceReader.ReadInt32(220192)) = ""
-                parts(ResourceReader.ReadInt32(220196)) = RecordStore.Defaults.Address
+                parts(ResourceReader.ReadInt32(220196)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(220200)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(220204)) = SelfHolder042.Invoke(RecordStore.Defaults.City)
+                parts(ResourceReader.ReadInt32(220204)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(220208)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(220212)) = SelfHolder042.Invoke(RecordStore.Defaults.ZipCode)
+                parts(ResourceReader.ReadInt32(220212)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(220216)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(220220)) = SelfHolder042.Invoke(RecordStore.Defaults.Country)
+                parts(ResourceReader.ReadInt32(220220)) = SelfHolder042.Invoke(RecordStore.Product.Country)
                 parts(ResourceReader.ReadInt32(220224)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(220228)) = phoneLine
                 ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(parts))
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(220232))
                 parts(ResourceReader.ReadInt32(220236)) = ""
-                parts(ResourceReader.ReadInt32(220240)) = SelfHolder042.Invoke(RecordStore.Defaults.Address)
+                parts(ResourceReader.ReadInt32(220240)) = SelfHolder042.Invoke(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(220244)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(220248)) = SelfHolder042.Invoke(RecordStore.Defaults.City)
+                parts(ResourceReader.ReadInt32(220248)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(220252)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(220256)) = SelfHolder042.Invoke(RecordStore.Defaults.ZipCode)
+                parts(ResourceReader.ReadInt32(220256)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
                 parts(ResourceReader.ReadInt32(220260)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(220264)) = SelfHolder042.Invoke(RecordStore.Defaults.Country)
+                parts(ResourceReader.ReadInt32(220264)) = SelfHolder042.Invoke(RecordStore.Product.Country)
                 parts(ResourceReader.ReadInt32(220268)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(220272)) = phoneLine
                 ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(parts))
@@ -238,23 +238,23 @@ Partial Public Class arReceiptA410
         Else
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(220276))
             parts(ResourceReader.ReadInt32(220280)) = ""
-            parts(ResourceReader.ReadInt32(220284)) = RecordStore.Defaults.Address
+            parts(ResourceReader.ReadInt32(220284)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(220288)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(220292)) = SelfHolder042.Invoke(RecordStore.Defaults.City)
+            parts(ResourceReader.ReadInt32(220292)) = SelfHolder042.Invoke(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(220296)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(220300)) = SelfHolder042.Invoke(RecordStore.Defaults.ZipCode)
+            parts(ResourceReader.ReadInt32(220300)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
             parts(ResourceReader.ReadInt32(220304)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(220308)) = SelfHolder042.Invoke(RecordStore.Defaults.Country)
+            parts(ResourceReader.ReadInt32(220308)) = SelfHolder042.Invoke(RecordStore.Product.Country)
             parts(ResourceReader.ReadInt32(220312)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(220316)) = phoneLine
             ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(parts))
         End If
 
-        flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(220320) <> 0) = ResourceReader.ReadInt32(220324), 1, 0) = ResourceReader.ReadInt32(220328)) Or (If(SlotHolder106.Invoke(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(220332) <> 0) = ResourceReader.ReadInt32(220336), 1, 0) = ResourceReader.ReadInt32(220340))
+        flag = (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(220320) <> 0) = ResourceReader.ReadInt32(220324), 1, 0) = ResourceReader.ReadInt32(220328)) Or (If(SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(220332) <> 0) = ResourceReader.ReadInt32(220336), 1, 0) = ResourceReader.ReadInt32(220340))
         ' This reads back the text just written to txtAddress and appends the separator and
         ' webLine. It must stay after the address is built.
         If flag Then ProtectedSelfHolder040.Apply(txtAddress, InstanceHolder095.Invoke(TextConverter.Apply(txtAddress), StringTable2.GetString(130359), webLine))
-        ProtectedSelfHolder040.Apply(txtCompanyFooter, DayHolder.Invoke("", RecordStore.Defaults.Footer))
+        ProtectedSelfHolder040.Apply(txtCompanyFooter, DayHolder.Invoke("", RecordStore.Product.FooterText))
 
         ' The form is read once here, so every client, amount and date field below comes from the
         ' same instance.

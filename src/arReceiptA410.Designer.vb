@@ -48,6 +48,7 @@ Partial Public Class arReceiptA410
     Friend WithEvents FieldBox32 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents FieldBox33 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents LblCodeBanque As DataDynamics.ActiveReports.Label
+    Friend WithEvents TextBox243 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblDueDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblReference As DataDynamics.ActiveReports.Label
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
@@ -131,6 +132,7 @@ Partial Public Class arReceiptA410
         Me.FieldBox32 = New DataDynamics.ActiveReports.TextBox()
         Me.FieldBox33 = New DataDynamics.ActiveReports.TextBox()
         Me.LblCodeBanque = New DataDynamics.ActiveReports.Label()
+        Me.TextBox243 = New DataDynamics.ActiveReports.TextBox()
         Me.lblDueDate = New DataDynamics.ActiveReports.Label()
         Me.lblReference = New DataDynamics.ActiveReports.Label()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
@@ -177,7 +179,7 @@ Partial Public Class arReceiptA410
         '
         'PageHeader1
         '
-        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.SpecialDiscountBox, Me.NetTotalBox, Me.txtAddress, Me.txtDate, Me.lblDate, Me.FieldBox01, Me.FieldBox02, Me.FieldBox03, Me.FieldBox04, Me.FieldBox05, Me.FieldBox06, Me.FieldBox07, Me.FieldBox08, Me.FieldBox09, Me.FieldBox10, Me.FieldBox11, Me.FieldBox12, Me.FieldBox13, Me.FieldBox14, Me.FieldBox15, Me.FieldBox16, Me.FieldBox17, Me.FieldBox18, Me.FieldBox19, Me.FieldBox20, Me.FieldBox21, Me.FieldBox22, Me.FieldBox23, Me.FieldBox24, Me.FieldBox25, Me.FieldBox26, Me.FieldBox27, Me.FieldBox28, Me.FieldBox29, Me.FieldBox30, Me.FieldBox31, Me.FieldBox32, Me.FieldBox33, Me.LblCodeBanque, Me.lblDueDate, Me.lblReference, Me.picLogo, Me.txtAddressDetail, Me.txtAmountInWords, Me.txtCity, Me.txtClient, Me.txtClientAddress, Me.txtClientCopy, Me.txtCompanyFooter, Me.txtCompanyInfo, Me.txtCompanyName, Me.txtDueDate, Me.txtNotes, Me.txtPhone, Me.txtReference, Me.txtVatNumber})
+        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.SpecialDiscountBox, Me.NetTotalBox, Me.txtAddress, Me.txtDate, Me.lblDate, Me.FieldBox01, Me.FieldBox02, Me.FieldBox03, Me.FieldBox04, Me.FieldBox05, Me.FieldBox06, Me.FieldBox07, Me.FieldBox08, Me.FieldBox09, Me.FieldBox10, Me.FieldBox11, Me.FieldBox12, Me.FieldBox13, Me.FieldBox14, Me.FieldBox15, Me.FieldBox16, Me.FieldBox17, Me.FieldBox18, Me.FieldBox19, Me.FieldBox20, Me.FieldBox21, Me.FieldBox22, Me.FieldBox23, Me.FieldBox24, Me.FieldBox25, Me.FieldBox26, Me.FieldBox27, Me.FieldBox28, Me.FieldBox29, Me.FieldBox30, Me.FieldBox31, Me.FieldBox32, Me.FieldBox33, Me.LblCodeBanque, Me.TextBox243, Me.lblDueDate, Me.lblReference, Me.picLogo, Me.txtAddressDetail, Me.txtAmountInWords, Me.txtCity, Me.txtClient, Me.txtClientAddress, Me.txtClientCopy, Me.txtCompanyFooter, Me.txtCompanyInfo, Me.txtCompanyName, Me.txtDueDate, Me.txtNotes, Me.txtPhone, Me.txtReference, Me.txtVatNumber})
         Me.PageHeader1.Height = 4.23!
         Me.PageHeader1.Name = "PageHeader1"
         Me.SpecialDiscountBox.Name = "SpecialDiscountBox"
@@ -375,88 +377,93 @@ Partial Public Class arReceiptA410
         Me.LblCodeBanque.Top = 2.64!
         Me.LblCodeBanque.Width = 2.40!
         Me.LblCodeBanque.Height = 0.2!
+        Me.TextBox243.Name = "TextBox243"
+        Me.TextBox243.Left = 0.00!
+        Me.TextBox243.Top = 2.86!
+        Me.TextBox243.Width = 2.40!
+        Me.TextBox243.Height = 0.2!
         Me.lblDueDate.Name = "lblDueDate"
-        Me.lblDueDate.Left = 0.00!
+        Me.lblDueDate.Left = 2.50!
         Me.lblDueDate.Top = 2.86!
         Me.lblDueDate.Width = 2.40!
         Me.lblDueDate.Height = 0.2!
         Me.lblReference.Name = "lblReference"
-        Me.lblReference.Left = 2.50!
+        Me.lblReference.Left = 5.00!
         Me.lblReference.Top = 2.86!
         Me.lblReference.Width = 2.40!
         Me.lblReference.Height = 0.2!
         Me.picLogo.Name = "picLogo"
-        Me.picLogo.Left = 5.00!
-        Me.picLogo.Top = 2.86!
+        Me.picLogo.Left = 0.00!
+        Me.picLogo.Top = 3.08!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.txtAddressDetail.Name = "txtAddressDetail"
-        Me.txtAddressDetail.Left = 0.00!
+        Me.txtAddressDetail.Left = 2.50!
         Me.txtAddressDetail.Top = 3.08!
         Me.txtAddressDetail.Width = 2.40!
         Me.txtAddressDetail.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 2.50!
+        Me.txtAmountInWords.Left = 5.00!
         Me.txtAmountInWords.Top = 3.08!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
         Me.txtCity.Name = "txtCity"
-        Me.txtCity.Left = 5.00!
-        Me.txtCity.Top = 3.08!
+        Me.txtCity.Left = 0.00!
+        Me.txtCity.Top = 3.30!
         Me.txtCity.Width = 2.40!
         Me.txtCity.Height = 0.2!
         Me.txtClient.Name = "txtClient"
-        Me.txtClient.Left = 0.00!
+        Me.txtClient.Left = 2.50!
         Me.txtClient.Top = 3.30!
         Me.txtClient.Width = 2.40!
         Me.txtClient.Height = 0.2!
         Me.txtClientAddress.Name = "txtClientAddress"
-        Me.txtClientAddress.Left = 2.50!
+        Me.txtClientAddress.Left = 5.00!
         Me.txtClientAddress.Top = 3.30!
         Me.txtClientAddress.Width = 2.40!
         Me.txtClientAddress.Height = 0.2!
         Me.txtClientCopy.Name = "txtClientCopy"
-        Me.txtClientCopy.Left = 5.00!
-        Me.txtClientCopy.Top = 3.30!
+        Me.txtClientCopy.Left = 0.00!
+        Me.txtClientCopy.Top = 3.52!
         Me.txtClientCopy.Width = 2.40!
         Me.txtClientCopy.Height = 0.2!
         Me.txtCompanyFooter.Name = "txtCompanyFooter"
-        Me.txtCompanyFooter.Left = 0.00!
+        Me.txtCompanyFooter.Left = 2.50!
         Me.txtCompanyFooter.Top = 3.52!
         Me.txtCompanyFooter.Width = 2.40!
         Me.txtCompanyFooter.Height = 0.2!
         Me.txtCompanyInfo.Name = "txtCompanyInfo"
-        Me.txtCompanyInfo.Left = 2.50!
+        Me.txtCompanyInfo.Left = 5.00!
         Me.txtCompanyInfo.Top = 3.52!
         Me.txtCompanyInfo.Width = 2.40!
         Me.txtCompanyInfo.Height = 0.2!
         Me.txtCompanyName.Name = "txtCompanyName"
-        Me.txtCompanyName.Left = 5.00!
-        Me.txtCompanyName.Top = 3.52!
+        Me.txtCompanyName.Left = 0.00!
+        Me.txtCompanyName.Top = 3.74!
         Me.txtCompanyName.Width = 2.40!
         Me.txtCompanyName.Height = 0.2!
         Me.txtDueDate.Name = "txtDueDate"
-        Me.txtDueDate.Left = 0.00!
+        Me.txtDueDate.Left = 2.50!
         Me.txtDueDate.Top = 3.74!
         Me.txtDueDate.Width = 2.40!
         Me.txtDueDate.Height = 0.2!
         Me.txtNotes.Name = "txtNotes"
-        Me.txtNotes.Left = 2.50!
+        Me.txtNotes.Left = 5.00!
         Me.txtNotes.Top = 3.74!
         Me.txtNotes.Width = 2.40!
         Me.txtNotes.Height = 0.2!
         Me.txtPhone.Name = "txtPhone"
-        Me.txtPhone.Left = 5.00!
-        Me.txtPhone.Top = 3.74!
+        Me.txtPhone.Left = 0.00!
+        Me.txtPhone.Top = 3.96!
         Me.txtPhone.Width = 2.40!
         Me.txtPhone.Height = 0.2!
         Me.txtReference.Name = "txtReference"
-        Me.txtReference.Left = 0.00!
+        Me.txtReference.Left = 2.50!
         Me.txtReference.Top = 3.96!
         Me.txtReference.Width = 2.40!
         Me.txtReference.Height = 0.2!
         Me.txtVatNumber.Name = "txtVatNumber"
-        Me.txtVatNumber.Left = 2.50!
+        Me.txtVatNumber.Left = 5.00!
         Me.txtVatNumber.Top = 3.96!
         Me.txtVatNumber.Width = 2.40!
         Me.txtVatNumber.Height = 0.2!

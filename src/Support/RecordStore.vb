@@ -137,11 +137,23 @@ Namespace Global.Support
             Public Sequence As Byte
             Public Count As Integer
             Public IsDeleted As Boolean
+            ''' <summary>
+            ''' The company's bank, branch address, header, footer and note texts and order details that the
+            ''' A4 receipts print, with the switches that show each.
+            ''' </summary>
+            Public AddressLine2, AlternateAddress, Ward, DireccionSucursal, ShortName, BankName, JobNumber, PONumber, MiscComment, FinanceComment, CompanyNote, HeaderNote, TopNote, BottomNote, ReceiptTitle, ReceiptNoteAlt, AlternateNotes, ReceivedFrom, FooterNote2, FooterLine1, FooterLine2, DefaultFooterText, LegalNotice, SerialReference, ServiceCode, ModeTerms, FreightTerms, NumberOfDecimals As String
+            Public ShowTopNote, ShowBottomNote, ShowSubHeader, ShowRegNo, ShowBalance, ShowLabels, ShowServiceCode, UseSerialReference, IsBilingual As Boolean
             ''' <summary>The cash window's last position flags and its total calculation mode (0 to 3).</summary>
             Public LastPosition As Byte
             Public CalculationMode As Integer
             ''' <summary>Which bills the cash list's bill search shows.</summary>
             Public PBrowseFlag As Byte
+            ''' <summary>
+            ''' The company's address parts, second phone and fax, bank account and the header, footer and
+            ''' note texts that the tax receipts print, with the switches that show each.
+            ''' </summary>
+            Public Phone2, Fax2, Number, HouseNo, Building, Apartment, Sector, Municipality, Activity, CustomerName, BankAccount, TaxDetails, CaptionText, Extra1Text, Extra2Text, Note1Key, Note2Key, LegendText, AlternateContactLine, SecondLogoFile, RegistrationText As String
+            Public ShowPhones, ShowPhoneLabels, UseTradeName, AltAddressFormat, IsForeign, IsHeadOffice, ShowAddress, ShowHeader1, ShowHeader2, ShowHeaderNote, ShowFooterNote, ShowCompanyName, ShowCashier, ShowPaid, ShowSecondLogo, PrintHeaderText, PrintFooterText, ShowExtra1, ShowExtra2, ShowNote1, ShowNote2, ShowLegend, ShowBankAccount As Boolean
             ''' <summary>
             ''' The settings row as DatabaseModule.LoadSettings reads it, one field per column in its order.
             ''' </summary>
@@ -162,6 +174,12 @@ Namespace Global.Support
             ''' </summary>
             Public CompanyName, Website, Street, Area, Provincia, LogoFile, StampFile, SealFile, BookPageTag, Mode, HeaderLine1, HeaderLine2, HeaderText1, HeaderText2, BillHeader1, BillHeader2, BillFooter1, FooterText, FooterMessage, BelriRiaware, Pie, ReceiptNote, ReceiptNotes, RegistryNote As String
             Public SlipFormat, PaperSizeOption, DiscountMode, ReceiptMode, RetentionMode As Integer
+            ''' <summary>
+            ''' The company's further details that the receipts print. UseLocalLabels picks the local
+            ''' caption set for the phone numbers and the address layout.
+            ''' </summary>
+            Public Mobile, CompanyNameEnglish, TradeName, Tagline, SignatureFile, LegalForm, LicenseNo, RegistrationNo, ContactLine As String
+            Public UseLocalLabels, ShowSignature, ShowCaption, ShowPaymentDate, IsInternational As Boolean
             Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
         End Structure
     End Module
