@@ -189,6 +189,12 @@ Namespace Global.Support
             Public Sequence As Byte
             Public Count As Integer
             Public IsDeleted As Boolean
+            ''' <summary>
+            ''' The company's bank, branch address, header, footer and note texts and order details that the
+            ''' A4 receipts print, with the switches that show each.
+            ''' </summary>
+            Public AddressLine2, AlternateAddress, Ward, DireccionSucursal, ShortName, BankName, JobNumber, PONumber, MiscComment, FinanceComment, CompanyNote, HeaderNote, TopNote, BottomNote, ReceiptTitle, ReceiptNoteAlt, AlternateNotes, ReceivedFrom, FooterNote2, FooterLine1, FooterLine2, DefaultFooterText, LegalNotice, SerialReference, ServiceCode, ModeTerms, FreightTerms, NumberOfDecimals As String
+            Public ShowTopNote, ShowBottomNote, ShowSubHeader, ShowRegNo, ShowBalance, ShowLabels, ShowServiceCode, UseSerialReference, IsBilingual As Boolean
             ''' <summary>The cash window's last position flags and its total calculation mode (0 to 3).</summary>
             Public LastPosition As Byte
             Public CalculationMode As Integer
