@@ -13,7 +13,7 @@ Partial Public Class frmInvoiceDetail
         ' Any open frmProduct instance counts, whatever opened it.
         Dim frmProductOpened = (From form In ReminderQueue.Invoke().OfType(Of frmProduct)()).Any
         If frmProductOpened Then
-            FormCloser.Execute(ReportContext.ActiveDocument.ProductForm)
+            FormCloser.Execute(ReportContext.ActiveDocument.frmProduct)
         End If
         ' The code box is emptied only when the save succeeds. Otherwise the picker opens so a
         ' product can be chosen instead.
@@ -26,7 +26,7 @@ Partial Public Class frmInvoiceDetail
                 DatabaseModule.UserName = ""
                 AppFlags.LookupMode = ResourceReader.ReadInt32(68352) <> 0
                 AppFlags.SelectMode = ResourceReader.ReadInt32(68356) <> 0
-                MeterHolder.Execute(ReportContext.ActiveDocument.ProductForm)
+                MeterHolder.Execute(ReportContext.ActiveDocument.frmProduct)
                 If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(68360) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(68364) <> 0) = ResourceReader.ReadInt32(68368), 1, 0) = ResourceReader.ReadInt32(68372) Then
                     SaveInvoiceDetail(DatabaseModule.UserName)
                 End If
@@ -42,7 +42,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub InvoiceDetailKeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         Dim frmProductOpened = (From form In ReminderQueue.Invoke().OfType(Of frmProduct)()).Any
         If frmProductOpened Then
-            FormCloser.Execute(ReportContext.ActiveDocument.ProductListForm)
+            FormCloser.Execute(ReportContext.ActiveDocument.frmProduct)
         End If
         ' The work is in the Else branch. It runs only when this condition is false, and the Then
         ' branch is left empty.
@@ -63,7 +63,7 @@ Partial Public Class frmInvoiceDetail
                     DatabaseModule.UserName = ""
                     AppFlags.LookupMode = ResourceReader.ReadInt32(68440) <> 0
                     AppFlags.SelectMode = ResourceReader.ReadInt32(68444) <> 0
-                    MeterHolder.Execute(ReportContext.ActiveDocument.ProductForm)
+                    MeterHolder.Execute(ReportContext.ActiveDocument.frmProduct)
                     If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(68448) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(68452) <> 0) = ResourceReader.ReadInt32(68456), 1, 0) = ResourceReader.ReadInt32(68460) Then
                         SaveInvoiceDetail(DatabaseModule.UserName)
                     End If

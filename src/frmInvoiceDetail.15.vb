@@ -18,7 +18,7 @@ Partial Public Class frmInvoiceDetail
                 Holder043.Invoke(txtItemCode)
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(35925)
-                MeterHolder.Invoke(ReportContext.ActiveDocument.NoticeForm)
+                MeterHolder.Invoke(ReportContext.ActiveDocument.MessageForm)
         End Select
     End Sub
 

@@ -14,7 +14,7 @@ Partial Public Class frmInvoiceDetail
     ''' </summary>
     Private Sub LoadInvoiceDetail()
 
-        DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(18980), SelfHolder007.Invoke(RecordStore.Defaults.Code))
+        DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(18980), SelfHolder007.Invoke(RecordStore.Product.Code))
 
         Dim Abate As Integer
         Dim VATTaxRate As Byte

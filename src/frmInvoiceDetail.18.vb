@@ -38,10 +38,10 @@ Partial Public Class frmInvoiceDetail
     Private Function BuildSummaryText() As String
         ' DatabaseModule.SqlText is shared, so it is set again right before each query that reads
         ' it.
-        DatabaseModule.SqlText = Resources.InvoiceNumberQuery() & CStr(RecordStore.Product.CompanyId)
+        DatabaseModule.SqlText = Resources.InvoiceNumberQuery() & CStr(RecordStore.Defaults.CompanyId)
         Dim bytLength As Byte
         Dim strPrefix, strFirstValue, strYear As String
-        Dim dt As DataTable = _dataBase.GetTable(DatabaseModule.SqlText, Resources.ItemCode(), Resources.Quantity(), Resources.Weight(), Resources.Purity())
+        Dim dt As DataTable = _dataBase.SetupFormat(DatabaseModule.SqlText, Resources.ItemCode(), Resources.Quantity(), Resources.Weight(), Resources.Purity())
         strFirstValue = CStr(dt.Rows(0)(0))
         strPrefix = ""
         Dim intYear As Integer
@@ -61,7 +61,7 @@ Partial Public Class frmInvoiceDetail
         ' The next number gets ZeroPadding in front, then only the rightmost bytLength characters
         ' are kept. If the stored setting is five characters long, the result is five characters,
         ' such as "00042" after the year.
-        Return strYear & Strings.Right(Resources.ZeroPadding() & CStr(_dataBase.GetSingleValue(DatabaseModule.SqlText)), bytLength)
+        Return strYear & Strings.Right(Resources.ZeroPadding() & CStr(_dataBase.ExecuteScalarSQL(DatabaseModule.SqlText)), bytLength)
     End Function
 
     Private Function GetStatusCode() As Byte
@@ -76,7 +76,7 @@ Partial Public Class frmInvoiceDetail
         If intDays = 0 Or IsNothing(intDays) Then
             Return 0
         Else
-            Return CInt(_dataBase.GetSingleValue(Resources.GetDueDate()))
+            Return CInt(_dataBase.ExecuteScalarSQL(Resources.GetDueDate()))
         End If
     End Function
     Private Function GetCheckBoxFlag(ByRef ctl As CheckBox) As Byte
@@ -98,9 +98,9 @@ Partial Public Class frmInvoiceDetail
         If cbOrientation.Checked = True Then
             ' The setting is stored before totals are recalculated, so the recalculation sees the
             ' new value.
-            _dataBase.RunProcedure(Resources.prcInsertSetting(), GetParameters("Setting", clsSettings.Orientation, ClsEnum.Yes))
+            _dataBase.SetData(Resources.prcInsertSetting(), GetParameters("Setting", clsSettings.Orientation, ClsEnum.Yes))
         Else
-            _dataBase.RunProcedure(Resources.prcInsertSetting(), GetParameters("Setting", clsSettings.Orientation, ClsEnum.No))
+            _dataBase.SetData(Resources.prcInsertSetting(), GetParameters("Setting", clsSettings.Orientation, ClsEnum.No))
         End If
         RecalculateTotals()
     End Sub
@@ -122,18 +122,18 @@ Partial Public Class frmInvoiceDetail
         ' character 13.
         If e.KeyCode = ClsEnum.Enter Then
             KeyPressOver(e, ClsEnum.Yes)
-            PlaySound(Configuration.KeyEnter)
+            PlaySound(Configurations.KeyEnter)
         Else
             KeyPressOver(e, ClsEnum.No)
         End If
     End Sub
 
     Private Sub HandleSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Select Case clsSettings.CheckPaperTemplate()
+        Select Case CheckPaperTemplate()
             Case ClsEnum.English, ClsEnum.Arabic, ClsEnum.FrenchNoTax
-                _dataBase.RunProcedure(Resources.prcInsertSetting(), GetParameters(Settings.Images, clsSettings.ShowImages, ClsEnum.No))
+                _dataBase.SetData(Resources.prcInsertSetting(), GetParameters(clsSettings.Images, clsSettings.ShowImages, ClsEnum.No))
             Case ClsEnum.ArabicWithTax
-                _dataBase.RunProcedure(Resources.prcInsertSetting(), GetParameters(Settings.Images, clsSettings.ShowImage, ClsEnum.No))
+                _dataBase.SetData(Resources.prcInsertSetting(), GetParameters(clsSettings.Images, clsSettings.ShowImage, ClsEnum.No))
         End Select
         RecalculateTotals()
     End Sub
@@ -146,7 +146,7 @@ Partial Public Class frmInvoiceDetail
         Dim frm As New frmEmployee
         Dim result As DialogResult = frm.ShowDialog()
         If Len(DatabaseModule.UserName) > 0 Or Trim(DatabaseModule.UserName) <> "" Then
-            LoadInvoice(DatabaseModule.UserName)
+            LoadInvoiceDetail(DatabaseModule.UserName)
         End If
         ' The name is cleared again so later readers find nothing left over from this lookup.
         DatabaseModule.UserName = ""
@@ -156,7 +156,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandleQuantityKeyPress2(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
-            PlaySound(Configuration.KeyEnter)
+            PlaySound(Configurations.KeyEnter)
         Else
             KeyPressOver(e, ClsEnum.No)
         End If
@@ -164,7 +164,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandlePriceKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
-            PlaySound(Configuration.KeyEnter)
+            PlaySound(Configurations.KeyEnter)
         Else
             KeyPressOver(e, ClsEnum.No)
         End If
@@ -172,7 +172,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandleDiscountKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
-            PlaySound(Configuration.KeyEnter)
+            PlaySound(Configurations.KeyEnter)
         Else
             KeyPressOver(e, ClsEnum.No)
         End If
@@ -181,7 +181,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandleTaxKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
-            PlaySound(Configuration.KeyEnter)
+            PlaySound(Configurations.KeyEnter)
         Else
             KeyPressOver(e, ClsEnum.No)
         End If
@@ -191,7 +191,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandleTotalKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
-            PlaySound(Configuration.KeyEnter)
+            PlaySound(Configurations.KeyEnter)
         Else
             KeyPressOver(e, ClsEnum.No)
         End If

@@ -1,3 +1,5 @@
+Imports Support
+
 Partial Public Class frmInvoiceDetail
     Inherits Form
 
@@ -33,9 +35,9 @@ Partial Public Class frmInvoiceDetail
             If cmbMaxNumOfCopiesReceipt.Text = "" Then cmbMaxNumOfCopiesReceipt.Text = 1
             ' The layout is chosen by paper size, then by the default copy setting. A pair with no
             ' matching Case prints nothing.
-            Select Case gcReceipt.PrintSize
+            Select Case ReportContext.ActiveDocument.Settings.PrintSize
                 Case giPaperA4
-                    Select Case gcReceipt.DefaultPrtCopies
+                    Select Case ReportContext.ActiveDocument.Settings.DefaultPrtCopies
                         Case giPaperA4
                             Dim rptObject As New arReceiptNormal
                             ' In the A4 and A5 branches RemoveControl(Me) always runs before
@@ -58,7 +60,7 @@ Partial Public Class frmInvoiceDetail
                 ' Select Case takes the first matching Case. A size equal to either of these
                 ' values never reaches the giPaperA5LC branch below.
                 Case giInvoiceA5, giInvoiceA5LC
-                    Select Case gcReceipt.DefaultPrtCopies
+                    Select Case ReportContext.ActiveDocument.Settings.DefaultPrtCopies
                         Case giPaperA5
                             Dim rptObject As New arReceiptA4
                             Call RemoveControl(Me)
@@ -94,7 +96,7 @@ Partial Public Class frmInvoiceDetail
                             Call rptObject.RptSet(Me, cmbMaxNumOfCopiesReceipt.Text)
                     End Select
                 Case giPaperA5LC
-                    Select Case gcReceipt.DefaultPrtCopies
+                    Select Case ReportContext.ActiveDocument.Settings.DefaultPrtCopies
                         Case giPaperA5
                             Dim rptObject As New arReceiptA408
                             Call RemoveControl(Me)
@@ -109,7 +111,7 @@ Partial Public Class frmInvoiceDetail
                             Call rptObject.RptSet(Me, cmbMaxNumOfCopiesReceipt.Text)
                     End Select
                 Case giPaperPOS
-                    Select Case gcReceipt.DefaultPrtCopies
+                    Select Case ReportContext.ActiveDocument.Settings.DefaultPrtCopies
                         ' Both values give the same layout.
                         Case giPaperPOS, giPaperA5
                             Dim rptObject As New arReceiptTaxA5
@@ -137,7 +139,7 @@ Partial Public Class frmInvoiceDetail
                             Call rptObject.RptSet(Me)
                     End Select
                 Case giPaperPOSLC
-                    Select Case gcReceipt.DefaultPrtCopies
+                    Select Case ReportContext.ActiveDocument.Settings.DefaultPrtCopies
                         ' One and two copies share a single layout, so the copy count does not
                         ' change which layout is used here.
                         Case giPosReceiptNoOfCopies1, giPosReceiptNoOfCopies2
@@ -160,7 +162,7 @@ Partial Public Class frmInvoiceDetail
         Else
             ' Without multi-copy, DefaultRcPrtCopies chooses the layout instead of
             ' DefaultPrtCopies. Only the standard, duplicate and triplicate settings print.
-            Select Case gcReceipt.DefaultRcPrtCopies
+            Select Case ReportContext.ActiveDocument.Settings.DefaultRcPrtCopies
                 Case giReceiptStandard
                     Dim rptObject As New arReceiptNormal1
                     Call rptObject.RptSet(Me)

@@ -106,7 +106,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)
         DatabaseModule.Caption = StringTable2.GetString(24949)
         ' The party list is reloaded only if the reader is still open after the confirm form.
-        MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmForm)
+        MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
         If DatabaseModule.IsReaderOpen Then
             Dim filter As String
             ' In this branch the combo box text is cleared before the reload, and a filter built

@@ -185,6 +185,6 @@ Partial Public Class frmInvoiceDetail
     End Sub
     Private Sub CaptureDialogResult(sender As Object, e As System.EventArgs)
         ' ShowDialog blocks until the preview dialog closes.
-        Dim result As DialogResult = ReportContext.ActiveDocument.PreviewDialog.ShowDialog()
+        Dim result As DialogResult = ReportContext.ActiveDocument.Instance.ShowDialog()
     End Sub
 End Class

@@ -27,4 +27,143 @@ Partial Public Class frmInvoiceDetail
         _vatTextBox.Text = Format(tax, "0.00")
         _grandTotalTextBox.Text = Format(net - discount + tax, "0.00")
     End Sub
+
+    ''' <summary>
+    ''' The mode the window was opened in; in VIEW mode nothing is exported.
+    ''' </summary>
+    Friend Mode As enuFormAction
+
+    ''' <summary>
+    ''' Set when a lookup box is cleared, so Tab moves on without the box holding the focus.
+    ''' </summary>
+    Private UnobstructedTabkey As Boolean
+
+    ''' <summary>
+    ''' True when the lines come from the payment and receipt item rates; then only quantity and
+    ''' unit price edits recalculate a line.
+    ''' </summary>
+    Private blnFromPayReceItemRates As Boolean
+
+    ''' <summary>
+    ''' The font and size of the item grid.
+    ''' </summary>
+    Private ReadOnly MasterFont As String = SystemFonts.DefaultFont.Name
+    Private ReadOnly gFontSize As Single = SystemFonts.DefaultFont.Size
+
+    ''' <summary>
+    ''' The column texts of the delete and document button columns. Their buttons show each cell's
+    ''' own value, so the column texts stay empty.
+    ''' </summary>
+    Private ReadOnly hlpDeleteRow As String = String.Empty
+    Private ReadOnly hlpDocument As String = String.Empty
+
+    ''' <summary>
+    ''' The receipt of the invoice: its number, whether it was paid online ("Y"), and whether the
+    ''' user may print a proforma or a receipt. Nothing sets them until the program does, so the
+    ''' receipt print leaves at its first check.
+    ''' </summary>
+    Private mstrReceiptNo As String
+    Private IsPaidOnline As String
+    Private mblnIsProformaPrintAllowed As Boolean
+    Private mblnIsReceiptPrintAllowed As Boolean
+
+    ''' <summary>
+    ''' The first two characters of the program's receipt numbers, and the message shown when the
+    ''' user may not print a receipt. The program's files hold no value for them, so each is empty.
+    ''' </summary>
+    Private ReadOnly gstrRcModifier As String = String.Empty
+    Private ReadOnly gstrNoRights As String = String.Empty
+
+    ''' <summary>
+    ''' How many copies of a receipt print, and whether the receipt layouts print several copies on
+    ''' one page (giReceiptMultiCopyYes).
+    ''' </summary>
+    Private giReceiptInvoiceCopies As Integer
+    Private giReceiptMultiCopy As Byte
+    Private Const giReceiptMultiCopyYes As Byte = ClsEnum.Yes
+
+    ''' <summary>
+    ''' The invoice type of a proforma invoice.
+    ''' </summary>
+    Private Const giProformaInvoiceType As Integer = 1
+
+    ''' <summary>
+    ''' The paper sizes of the receipt settings (PrintSize). The A5 invoice sizes are the A5 paper
+    ''' sizes under the invoice's name.
+    ''' </summary>
+    Private Const giPaperA4 As Integer = 0
+    Private Const giPaperA5 As Integer = 1
+    Private Const giPaperA5LC As Integer = 2
+    Private Const giPaperPOS As Integer = 3
+    Private Const giPaperPOSLC As Integer = 4
+    Private Const giInvoiceA5 As Integer = giPaperA5
+    Private Const giInvoiceA5LC As Integer = giPaperA5LC
+
+    ''' <summary>
+    ''' The copy layouts of the receipt settings (DefaultPrtCopies, DefaultRcPrtCopies): a POS
+    ''' receipt's one or two copies, and which of the standard, duplicate and triplicate copies
+    ''' print. A paper size stands for the plain layout of that paper.
+    ''' </summary>
+    Private Const giPosReceiptNoOfCopies1 As Integer = 1
+    Private Const giPosReceiptNoOfCopies2 As Integer = 2
+    Private Const giReceiptStandard As Integer = 5
+    Private Const giReceiptDuplicate As Integer = 6
+    Private Const giReceiptTriplicate As Integer = 7
+    Private Const giReceiptStandardDuplicate As Integer = 8
+    Private Const giReceiptStandardTriplicate As Integer = 9
+    Private Const giReceiptDuplicateTriplicate As Integer = 10
+    Private Const giReceiptStandardDuplicateTriplicate As Integer = 11
+
+    ''' <summary>
+    ''' With flag Yes the key is taken (it does not reach the box) and the focus moves to the next
+    ''' control in tab order; with No the key goes on to the box.
+    ''' </summary>
+    Private Sub KeyPressOver(ByVal e As KeyEventArgs, ByVal flag As Byte)
+        If flag = ClsEnum.Yes Then
+            e.SuppressKeyPress = True
+            Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
+        End If
+    End Sub
+
+    Private Sub KeyPressOver(ByVal e As KeyPressEventArgs, ByVal flag As Byte)
+        If flag = ClsEnum.Yes Then
+            e.Handled = True
+            Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Plays the sound file, when there is one.
+    ''' </summary>
+    Private Sub PlaySound(ByVal soundFile As String)
+        If soundFile <> "" AndAlso IO.File.Exists(soundFile) Then
+            Using player As New System.Media.SoundPlayer(soundFile)
+                player.Play()
+            End Using
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The argument list of a settings procedure: the values in order, comma-separated.
+    ''' </summary>
+    Private Function GetParameters(ByVal ParamArray values() As Object) As String
+        Return String.Join(",", values)
+    End Function
+
+    ''' <summary>
+    ''' Writes a line's tax into its Tax Amt cell: the A bill value at its rate, the PR bill value
+    ''' at its rate, and the additional tax.
+    ''' </summary>
+    Private Sub CalcTax(ByVal rowIndex As Integer, ByVal aBillValue As Double, ByVal aBillRate As Double, ByVal additionalTax As Object, ByVal prBillValue As Double, ByVal prBillRate As Double)
+        Dim tax As Double = aBillValue * aBillRate / 100 + prBillValue * prBillRate / 100 + Val(ConvertNulltoEmptyString(additionalTax))
+        _dataGridView.Item("TaxAmt", rowIndex).Value = Math.Round(tax, 2)
+    End Sub
+
+    ''' <summary>
+    ''' Takes the print preview off the window before a receipt layout prints, so the receipt is not
+    ''' drawn over the one shown.
+    ''' </summary>
+    Private Sub RemoveControl(ByVal form As frmInvoiceDetail)
+        form._viewerOne.Document = Nothing
+    End Sub
 End Class

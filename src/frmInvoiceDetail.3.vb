@@ -112,7 +112,7 @@ Partial Class frmInvoiceDetail
                 DatabaseModule.Command = New System.Data.OleDb.OleDbCommand("", DatabaseModule.Connection)
             End If
 
-            DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.Command)
+            DatabaseModule.Adapter = New System.Data.OleDb.OleDbDataAdapter(DatabaseModule.Command)
             DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
             DatabaseModule.Adapter.Dispose()
             DatabaseModule.Command.Dispose()

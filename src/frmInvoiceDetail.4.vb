@@ -73,14 +73,10 @@ Partial Public Class frmInvoiceDetail
 
         btnExportPdf = New System.Windows.Forms.ToolStripButton(StringTable2.GetString(84775))
         _viewerOne.Toolbar.ToolStrip.Items.Add(btnExportPdf)
-        ' The icon is applied only when the resource exists, so a missing image leaves a text-only
-        ' button.
-        If DatabaseModule.MessageText.GetObject(StringTable2.GetString(84804)) IsNot Nothing Then btnExportPdf.Image = CType(DatabaseModule.MessageText.GetObject(StringTable2.GetString(84804)), Image)
         AddHandler btnExportPdf.Click, AddressOf OnExportPdfClicked
 
         btnExportFile = New System.Windows.Forms.ToolStripButton(StringTable2.GetString(84827))
         _viewerOne.Toolbar.ToolStrip.Items.Add(btnExportFile)
-        If DatabaseModule.MessageText.GetObject(StringTable2.GetString(84856)) IsNot Nothing Then btnExportFile.Image = CType(DatabaseModule.MessageText.GetObject(StringTable2.GetString(84856)), Image)
         If AppFlags.IsQuietMode = (ConstantTable.ReadInt32(64472) <> 0) Then
             btnExportFile.Enabled = ConstantTable.ReadInt32(64476) <> 0
         Else
@@ -91,7 +87,6 @@ Partial Public Class frmInvoiceDetail
         ' _reportButton must already be assigned before this method runs, because it is added and
         ' wired here without being created.
         _viewerOne.Toolbar.ToolStrip.Items.Add(_reportButton)
-        If DatabaseModule.MessageText.GetObject(StringTable2.GetString(109935)) IsNot Nothing Then _reportButton.Image = CType(DatabaseModule.MessageText.GetObject(StringTable2.GetString(109935)), Image)
         AddHandler _reportButton.Click, AddressOf OnReportButtonClick
 
         With _viewerOne
@@ -103,7 +98,7 @@ Partial Public Class frmInvoiceDetail
         ' Printing is skipped when the grid row count equals the configured value.
         If _dataGridView.RowCount = ConstantTable.ReadInt32(64488) Then Exit Sub
         Try
-            Dim result As DialogResult = ReportContext.ActiveDocument.PrintSetupForm.ShowDialog()
+            Dim result As DialogResult = ReportContext.ActiveDocument.frmSetMargin.ShowDialog()
         Catch ex As Exception
             Dim errorResult As DialogResult = MessageBox.Show(ex.Message, StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(64492), MessageBoxButtons), CType(ConstantTable.ReadInt32(64496), MessageBoxIcon))
         End Try

@@ -1,6 +1,7 @@
 Imports BillXPress.ModEnums
 Imports BelriRia.ModEnums
 Imports BelriRia.Printing_Layouts
+Imports Support
 
 Partial Public Class frmInvoiceDetail
 
@@ -10,7 +11,7 @@ Partial Public Class frmInvoiceDetail
                                   ByVal e As System.EventArgs)
     
         ' View-only mode leaves before any dialog is shown.
-        If Mode = frmMode.View Then
+        If Mode = enuFormAction.VIEW Then
             Exit Sub
         End If
 
@@ -20,7 +21,7 @@ Partial Public Class frmInvoiceDetail
 
                 Dim dlgSave As New SaveFileDialog
                 With dlgSave
-                    .Title = Localization.TranslationManager.Translate(5268)
+                    .Title = PubTranslate.Translate(5268)
                     .DefaultExt = "rtf"
                     .FileName = ExportFiles.GeneratePdfFileName()
                     .OverwritePrompt = True
@@ -32,7 +33,7 @@ Partial Public Class frmInvoiceDetail
                     Dim xlsExport As New DataDynamics.ActiveReports.Export.Xls.XlsExport()
                     Dim xls As New DataDynamics.ActiveReports.Export.Xls.XlsExport()
 
-                    xls.Export(currentDoc.Pages, dlgSave.FileName)
+                    xls.Export(_viewerOne.Document.Pages, dlgSave.FileName)
 
                     ' Runs only after the export returns, so a failed export never opens a file.
                     ' Windows picks the program by the file's extension.

@@ -22,7 +22,7 @@ Partial Public Class frmInvoiceDetail
         txtOtherReference.Text = ""
         LoadSettings()
         _invoiceIdTextBox.Text = CStr(RecordStore.Product.NextInvoiceNo)
-        FillCombo(_comboBoxData, cbCustomers, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
+        ComboBoxLoader.Invoke(_comboBoxData, cbCustomers, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
         ' This runs after FillCombo because SelectedValue can only match an item that is already
         ' in the list.
         cbCustomers.SelectedValue = RecordStore.Product.DefaultCustomerId
@@ -73,7 +73,7 @@ Partial Public Class frmInvoiceDetail
         txtLedger.Tag = ResourceReader.ReadInt32(64544)
         _employeeNameTextBox.Tag = ResourceReader.ReadInt32(64548)
         txtBank.Tag = ResourceReader.ReadInt32(64552)
-        txtBankAccountNo.Text = RecordStore.Product.DefaultBankAccountNo
+        txtBankAccountNo.Text = RecordStore.Product.BankAccount
         txtTermsOfDelivery.Text = RecordStore.Product.DefaultTermsOfDelivery
         ' In VB a Nothing default compares equal to "", so it goes to the Else branch and the box
         ' is cleared.
@@ -92,8 +92,8 @@ Partial Public Class frmInvoiceDetail
         Else
             _conditionTextBox.Text = ""
         End If
-        If RecordStore.Product.DefaultFooter <> "" Then
-            txtFooter.Text = RecordStore.Product.DefaultFooter
+        If RecordStore.Product.DefaultFooterText <> "" Then
+            txtFooter.Text = RecordStore.Product.DefaultFooterText
         Else
             txtFooter.Text = ""
         End If

@@ -176,7 +176,7 @@ Partial Public Class frmInvoiceDetail
 
             ' The terms list must be loaded before SelectedValue is set, or the value has nothing
             ' to match.
-            _comboBoxData.LoadCombo(cmbTerms, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
+            _comboBoxData.PopulateComboBox(cmbTerms, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
             cmbTerms.SelectedValue = "" & I_dtbData.Rows(0)(StringTable2.GetString(14220))
 
             txtCarrier.Text = "" & ConvertNulltoEmptyString(I_dtbData.Rows(0)(StringTable2.GetString(54623)))

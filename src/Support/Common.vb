@@ -3,6 +3,12 @@
 ''' </summary>
 Friend NotInheritable Class Common
     ''' <summary>
+    ''' The bill type (the invoice window's bill type box value) of an export invoice from an
+    ''' export-oriented unit.
+    ''' </summary>
+    Friend Const Exportinvoice_EOU As Integer = 2
+
+    ''' <summary>
     ''' True when a file is at the path.
     ''' </summary>
     Friend Shared Function IsFileExist(ByVal path As String) As Boolean

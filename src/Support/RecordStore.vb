@@ -109,6 +109,10 @@ Namespace Global.Support
             Public UseLocalLabels As Boolean
             ''' <summary>Whether the receipts print the customer's previous balance.</summary>
             Public ShowPreviousDue As Boolean
+            ''' <summary>The back colour of a box that the invoice window locks, and the customer
+            ''' type whose prices the invoice window reads.</summary>
+            Public DisabledBackColor As Color
+            Public CWholeSale As Integer
         End Structure
 
         Public Structure ReceiptRecord
@@ -240,6 +244,15 @@ Namespace Global.Support
             Public Slogan As String
             Public ShowSlogan As Boolean
             Public ShowValidityDate As Boolean
+            ''' <summary>
+            ''' The invoice window's defaults for a new invoice: its number, customer, payment term,
+            ''' currency, place of supply, transport, delivery terms, notes, declaration, terms, credit
+            ''' days, bank and reverse charge.
+            ''' </summary>
+            Public NextInvoiceNo As Long
+            Public DefaultCustomerId, DefaultCreditDays, DefaultBankId As Integer
+            Public DefaultPayTerm, DefaultCurrency, DefaultPlaceOfSupply, DefaultTransportMode, DefaultTermsOfDelivery, DefaultNotes, DefaultDeclaration, DefaultTerms As String
+            Public DefaultReverseCharge As Boolean
         End Structure
     End Module
 End Namespace
