@@ -78,7 +78,7 @@ Partial Public Class frmInvoiceDetail
 
 #Region "Product Detail section : Operation methods"
 
-    Private Sub ProductLookupClick(sender As Object, e As EventArgs)
+    Private Sub ProductLookupClick(sender As Object, e As EventArgs) Handles _searchProductButton.Click
         ' UserName starts empty, so only a value set while the picker is open can be saved.
         DatabaseModule.UserName = ""
         AppFlags.LookupMode = ResourceReader.ReadInt32(68320) <> 0
@@ -93,9 +93,9 @@ Partial Public Class frmInvoiceDetail
         DatabaseModule.UserName = ""
         Holder043.Execute(txtProductCode)
     End Sub
-    Private Sub SpareButtonClick(sender As Object, e As EventArgs)
+    Private Sub SpareButtonClick(sender As Object, e As EventArgs) Handles btnDelete.Click
     End Sub
-    Private Sub ClearFormClick(sender As Object, e As EventArgs)
+    Private Sub ClearFormClick(sender As Object, e As EventArgs) Handles btnNew.Click
         StringDateHelpers.ClearInputLanguages()
     End Sub
 

@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class frmInvoiceDetail
     Inherits Form
 
-    Private Sub HandleGridCellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub HandleGridCellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles _dataGridView.CellClick
         ' Clicks whose value after the offset is 0, 1 or 5 match a case with no body, so they do
         ' nothing, and values not listed are ignored as well.
         Select Case LineItemHolder.Invoke(e) - ResourceReader.ReadInt32(68668)
@@ -61,7 +61,7 @@ Partial Public Class frmInvoiceDetail
         Holder043.Invoke(txtItemCode)
     End Sub
 
-    Private Sub UpdateSelectionState(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateSelectionState(ByVal sender As Object, ByVal e As EventArgs) Handles chkSelection.CheckedChanged
         If BoolConverter.Invoke(chkSelection) Then
             LoadInvoiceDetail()
             DepositHolder.Invoke(txtSelection, ResourceReader.ReadInt32(68828) <> 0)
@@ -75,7 +75,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
 #Region "Options"
-    Private Sub SelectCustomer(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SelectCustomer(ByVal sender As Object, ByVal e As EventArgs) Handles _searchCustomerButton.Click
         ' The shared name is cleared before the dialog, so a value left from an earlier lookup is
         ' never loaded.
         DatabaseModule.UserName = ""

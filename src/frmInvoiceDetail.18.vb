@@ -94,7 +94,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
 
-    Private Sub HandleCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbOrientation.CheckedChanged
         If cbOrientation.Checked = True Then
             ' The setting is stored before totals are recalculated, so the recalculation sees the
             ' new value.
@@ -105,7 +105,7 @@ Partial Public Class frmInvoiceDetail
         RecalculateTotals()
     End Sub
 
-    Private Sub HandleStatusChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleStatusChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbShowStatus.CheckedChanged
         If cbShowStatus.Checked Then
             _dataGridView.Columns(Resources.StatusColumn()).Visible = True
             _dataGridView.Columns(Resources.StatusDateColumn()).Visible = True
@@ -117,7 +117,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
 
-    Private Sub HandleKeyDown3(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub HandleKeyDown3(ByVal sender As Object, ByVal e As KeyEventArgs) Handles _postCodeTextBox.KeyDown
         ' KeyDown tests the key code for Enter, while the KeyPress handlers below test for
         ' character 13.
         If e.KeyCode = ClsEnum.Enter Then
@@ -128,7 +128,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _printFormatComboBox.SelectedIndexChanged
         Select Case CheckPaperTemplate()
             Case ClsEnum.English, ClsEnum.Arabic, ClsEnum.FrenchNoTax
                 _dataBase.SetData(Resources.prcInsertSetting(), GetParameters(clsSettings.Images, clsSettings.ShowImages, ClsEnum.No))
@@ -138,7 +138,7 @@ Partial Public Class frmInvoiceDetail
         RecalculateTotals()
     End Sub
 
-    Private Sub HandleEmployeeLookup(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleEmployeeLookup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _employeeButton.Click
         ' After the dialog, any non-blank name in DatabaseModule.UserName is loaded as an invoice.
         ' Clearing it first stops an earlier value from counting as a new choice.
         DatabaseModule.UserName = ""
@@ -153,7 +153,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
 
-    Private Sub HandleQuantityKeyPress2(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub HandleQuantityKeyPress2(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtAmountPaid.KeyPress
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
             PlaySound(Configurations.KeyEnter)
@@ -161,7 +161,7 @@ Partial Public Class frmInvoiceDetail
             KeyPressOver(e, ClsEnum.No)
         End If
     End Sub
-    Private Sub HandlePriceKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub HandlePriceKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtAdvancePaid.KeyPress
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
             PlaySound(Configurations.KeyEnter)
@@ -169,7 +169,7 @@ Partial Public Class frmInvoiceDetail
             KeyPressOver(e, ClsEnum.No)
         End If
     End Sub
-    Private Sub HandleDiscountKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub HandleDiscountKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtAdjustment.KeyPress
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
             PlaySound(Configurations.KeyEnter)
@@ -178,7 +178,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleTaxKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub HandleTaxKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtOtherTaxAmount.KeyPress
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
             PlaySound(Configurations.KeyEnter)
@@ -188,7 +188,7 @@ Partial Public Class frmInvoiceDetail
 
 
     End Sub
-    Private Sub HandleTotalKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub HandleTotalKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles _grandTotalTextBox.KeyPress
         If Asc(e.KeyChar) = 13 Then
             KeyPressOver(e, ClsEnum.Yes)
             PlaySound(Configurations.KeyEnter)

@@ -5,7 +5,7 @@ Partial Class frmInvoiceDetail
     ''' Both branches write a flag to e, so every key press leaves an explicit value set by this
     ''' handler.
     ''' </summary>
-    Private Sub ValidateEnterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ValidateEnterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _discountPercentTextBox.KeyPress
         If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71360) Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71364) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
@@ -14,7 +14,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub SuppressKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub SuppressKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _discountPercentTextBox.KeyDown
         ' The key value is compared as an Integer. Only the matched key has its flag set and the
         ' follow-up call made. Other keys leave e untouched.
         If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(71372) Then
@@ -23,7 +23,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub FilterNumericKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterNumericKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _specialDiscountTextBox.KeyPress
         Dim h As Integer
         If Not Support.BoolConverter.Invoke(chkNumericOnly) OrElse Not Support.LotTracking.Invoke(chkNumericOnly) Then
             h = Support.ConstantTable.ReadInt32(71380)
@@ -45,7 +45,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub SuppressEnterKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub SuppressEnterKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _specialDiscountTextBox.KeyDown
         ' Same shape as SuppressKeyDown, with its own table entries. Changing one does not change
         ' the other.
         If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(71404) Then
@@ -54,7 +54,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleEnterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleEnterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _telephoneTextBox.KeyPress
         If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71412) Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71416) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
@@ -69,7 +69,7 @@ Partial Class frmInvoiceDetail
     ''' flagged and the follow-up call is made. Any other key is flagged either from the
     ''' auto-calculate state or from a check of the key against the field's current text.
     ''' </summary>
-    Private Sub FilterAmountKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterAmountKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAmount.KeyPress
         Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71424)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71428) <> 0)
@@ -88,7 +88,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub FilterQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtReturns.KeyPress
         Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71440)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71444) <> 0)
@@ -103,7 +103,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub FilterPriceKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterPriceKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrice.KeyPress
         Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71456)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71460) <> 0)
@@ -118,7 +118,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub FilterDiscountKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterDiscountKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _discountTextBox.KeyPress
         Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71472)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71476) <> 0)
@@ -133,7 +133,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub FilterTaxKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterTaxKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _vatTextBox.KeyPress
         Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71488)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71492) <> 0)
@@ -148,11 +148,11 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub RefreshDetailGrid(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshDetailGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _searchTextBox.Enter
         Support.StringDateHelpers.ClearInputLanguages()
     End Sub
 
-    Private Sub ValidateItemCode(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateItemCode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemCode.Leave
         ' Or, not OrElse: both tests always run, so ReportExporter.Invoke reads the text even when
         ' the first test has already matched.
         If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtItemCode), "", Support.ConstantTable.ReadInt32(71504) <> 0) = Support.ConstantTable.ReadInt32(71508) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtItemCode)) = Support.ConstantTable.ReadInt32(71512) Then
@@ -160,7 +160,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleItemCodeKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleItemCodeKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemCode.KeyPress
         Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71520)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71524) <> 0)
@@ -189,11 +189,11 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub RefreshInvoiceTotals(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshInvoiceTotals(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _customerNameTextBox.Enter
         Support.StringDateHelpers.ClearInputLanguages()
     End Sub
 
-    Private Sub HandleQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _quantityTextBox.KeyPress
         Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71556)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71560) <> 0)

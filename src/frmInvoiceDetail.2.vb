@@ -2,7 +2,7 @@ Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub HandleKeyDown2(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDown2(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Each case is an offset from a base key code read from the constant table, so changing
         ' that base moves every binding together. Offsets 1, 3, 6 and any others match no case and
         ' do nothing.

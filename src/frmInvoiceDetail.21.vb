@@ -4,7 +4,7 @@ Partial Public Class frmInvoiceDetail
     Inherits Form
 
     Private Sub OnPrintInvoiceClick(sender As System.Object,
-                           e As System.EventArgs)
+                           e As System.EventArgs) Handles PrintButton.Click
 #Region "Form Validation"
         ' Or does not short-circuit, so every test here runs each time. Any one of them stops
         ' printing: no receipt number, paid online, printing not allowed for this invoice type, or

@@ -64,7 +64,7 @@ Partial Public Class frmInvoiceDetail
     ''' Recomputes which fields are enabled from the current invoice type and payment type. It can
     ''' run repeatedly without harm.
     ''' </summary>
-    Private Sub RefreshComboBoxStates(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshComboBoxStates(ByVal sender As Object, ByVal e As EventArgs) Handles cmbInvoiceType.SelectedIndexChanged
         ' When this holds, the status combo is set from the invoice type. Otherwise it is set from
         ' a value derived from its own current selection.
         Dim matches As Boolean = SlotHolder078.Execute(PloverHolder.Invoke(cmbInvoiceType), CObj(ReceiptHolder.Invoke(cmbInvoiceType)), ResourceReader.ReadInt32(72736) <> 0)
@@ -103,7 +103,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandleFormDeactivated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Deactivate
     End Sub
 
-    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles _saveButton.Click
         DatabaseModule.Caption = StringTable2.GetString(24949)
         ' The party list is reloaded only if the reader is still open after the confirm form.
         MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
@@ -122,7 +122,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandlePrimaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandlePrimaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _customerIdTextBox.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72796) Then
             ' Every key handler that matches its key calls SlotHolder130 with the same string id.
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(72800) <> 0)
@@ -134,21 +134,21 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandlePrimaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandlePrimaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _customerIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72804) Then
             StockTracker2.Invoke(e, ResourceReader.ReadInt32(72808) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub HandlePrimaryEscapeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandlePrimaryEscapeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _customerTaxIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72812) Then
             SwiftHolder.Invoke(e, ResourceReader.ReadInt32(72816) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub HandleSecondaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleSecondaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _invoiceIdTextBox.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72820) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(72824) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -157,17 +157,17 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleSecondaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleSecondaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _invoiceIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72828) Then
             StockTracker2.Invoke(e, ResourceReader.ReadInt32(72832) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub HandleTextKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleTextKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _bankRefTextBox.KeyPress
     End Sub
 
-    Private Sub HandleNavigationKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleNavigationKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _bankRefTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72836) Then
             StockTracker2.Invoke(e, ResourceReader.ReadInt32(72840) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))

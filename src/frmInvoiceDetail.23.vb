@@ -7,7 +7,7 @@ Partial Public Class frmInvoiceDetail
     ''' Sets control states from the payment method and the remaining amount in three passes. The
     ''' order of the passes decides which write to a shared control wins.
     ''' </summary>
-    Private Sub UpdateInvoiceControls(sender As Object, e As EventArgs)
+    Private Sub UpdateInvoiceControls(sender As Object, e As EventArgs) Handles _payMethodComboBox.SelectedIndexChanged
         ' Or does not short-circuit, so the payment method is read twice. txtCheckDetails is set
         ' only here, and no later pass changes it.
         Dim condition As Boolean = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72848) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72852)
@@ -59,7 +59,7 @@ Partial Public Class frmInvoiceDetail
     ''' The other key-press validators below share this body and differ only in the compared value.
     ''' The character is converted twice, once for the match and once for the fallback.
     ''' </summary>
-    Private Sub ValidateNumericKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateNumericKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFirstAmount.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(72960) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(72964) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -68,11 +68,11 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub OnNoAction(sender As Object, e As EventArgs)
+    Private Sub OnNoAction(sender As Object, e As EventArgs) Handles _paymentTypeComboBox.SelectedIndexChanged
 
     End Sub
 
-    Private Sub OnPrimaryTextValidated(sender As Object, e As EventArgs)
+    Private Sub OnPrimaryTextValidated(sender As Object, e As EventArgs) Handles txtFirstAmount.Validated
         ' Or evaluates both checks even when the first one matches. Either match resets the field
         ' to the same fixed text the second amount uses.
         If SlotHolder106.Execute(Holder045.Apply(txtFirstAmount), "", ResourceReader.ReadInt32(72968) <> 0) = ResourceReader.ReadInt32(72972) Or EmptyStringCheck.Execute(Holder045.Apply(txtFirstAmount)) = ResourceReader.ReadInt32(72976) Then
@@ -83,7 +83,7 @@ Partial Public Class frmInvoiceDetail
         RecalculateTotals()
     End Sub
 
-    Private Sub OnSecondaryTextValidated(sender As Object, e As EventArgs)
+    Private Sub OnSecondaryTextValidated(sender As Object, e As EventArgs) Handles txtSecondAmount.Validated
         ' Mirrors the first amount's rule, so both fields fall back to the same text before the
         ' totals are recalculated.
         If SlotHolder106.Execute(Holder045.Apply(txtSecondAmount), "", ResourceReader.ReadInt32(72980) <> 0) = ResourceReader.ReadInt32(72984) Or EmptyStringCheck.Execute(Holder045.Apply(txtSecondAmount)) = ResourceReader.ReadInt32(72988) Then
@@ -92,7 +92,7 @@ Partial Public Class frmInvoiceDetail
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged(sender As Object, e As EventArgs)
+    Private Sub OnAmountChanged(sender As Object, e As EventArgs) Handles chkShowColumns.CheckedChanged
         If BatchHolder2.Apply(chkShowColumns) Then
             ' Both branches look up the same two columns by name and differ only in the value they
             ' set.
@@ -106,7 +106,7 @@ Partial Public Class frmInvoiceDetail
         RecalculateTotals()
     End Sub
 
-    Private Sub ConfigureAutoComplete(sender As Object, e As EventArgs)
+    Private Sub ConfigureAutoComplete(sender As Object, e As EventArgs) Handles chkSearchMode.CheckedChanged
         ' Paired with the call at the end of the method, so both branches run between the two.
         Holder114.Apply(_searchTextBox)
         If BoolConverter.Apply(chkSearchMode) Then
@@ -128,7 +128,7 @@ Partial Public Class frmInvoiceDetail
         Holder043.Apply(_searchTextBox)
     End Sub
 
-    Private Sub OnPrimaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnPrimaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtFirstAmount.KeyDown
         ' The key is compared as an integer. Every key-down handler here has this shape and shows
         ' the same message string as the key-press validators.
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73024) Then
@@ -137,42 +137,42 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub OnSecondaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnSecondaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtSecondAmount.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73032) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73036) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnTertiaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnTertiaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtTermDays.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73040) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73044) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnQuaternaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnQuaternaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtRoundOff.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73048) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73052) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnQuinaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnQuinaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtCreditLimit.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73056) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73060) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnSenaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnSenaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtCreditTerm.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73064) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73068) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub ValidateDecimalKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateDecimalKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSecondAmount.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73072) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73076) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -181,7 +181,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub ValidateIntegerKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateIntegerKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTermDays.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73080) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73084) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -190,7 +190,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub ValidateSignedKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateSignedKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRoundOff.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73088) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73092) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -199,7 +199,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub OnSeptenaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnSeptenaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtFreight.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73096) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73100) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))

@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub FilterAmountKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterAmountKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtInsurance.KeyPress
         ' Enter arrives in KeyPress as character code 13, which equals Keys.Enter. Marking it
         ' handled keeps the carriage return out of the box, and TAB then moves focus in tab order.
         If Asc(e.KeyChar) = Keys.Enter Then
@@ -14,7 +14,7 @@ Partial Public Class frmInvoiceDetail
             e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
         End If
     End Sub
-    Private Sub PrintInvoiceClicked(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PrintInvoiceClicked(ByVal sender As Object, ByVal e As EventArgs) Handles _previewButton.Click
 
         ' VB's Or does not short-circuit, so all three checks run even when the text is empty.
         ' CheckAddProjectItem then receives "", and Val("") gives 0.
@@ -78,32 +78,32 @@ Partial Public Class frmInvoiceDetail
         _viewerOne.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73200), avobe)
         _viewerOne.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73204), New DataDynamics.ActiveReports.Toolbar.Separator())
     End Sub
-    Private Sub FilterQuantityKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterQuantityKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtOtherDeduction.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub FilterPriceKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterPriceKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtWithholdingAmount.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub FilterDiscountKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterDiscountKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtStampDuty.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub PreviewCoverPage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PreviewCoverPage(ByVal sender As Object, ByVal e As EventArgs) Handles _coverTabItem.Click
         AppFlags.IsCurrency = ResourceReader.ReadInt32(73208)
         Dim TotalPage As New arCoverPage()
         TotalPage.Run()
         _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73212)
         _viewerOne.Document = TotalPage.Document
     End Sub
-    Private Sub PrintCoverPage(sender As Object, e As EventArgs)
+    Private Sub PrintCoverPage(sender As Object, e As EventArgs) Handles _printCoverPageButton.Click
         AppFlags.IsCurrency = ResourceReader.ReadInt32(73216)
         Dim TotalPage As New arCoverPage()
         TotalPage.Run()
@@ -132,13 +132,13 @@ Partial Public Class frmInvoiceDetail
         End Select
     End Sub
 
-    Private Sub FilterTaxKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterTaxKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecondTax.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub FilterRateKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterRateKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles _vatRateTextBox.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
@@ -146,13 +146,13 @@ Partial Public Class frmInvoiceDetail
             e.Handled = StringDateHelpers.IsSignedDigitCode(Asc(e.KeyChar))
         End If
     End Sub
-    Private Sub FilterCodeKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterCodeKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCode.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub MoveNextOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub MoveNextOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _dateInvoicePicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' In KeyDown, suppressing the key also cancels the KeyPress that would follow, so no
             ' character reaches the control.
@@ -164,26 +164,26 @@ Partial Public Class frmInvoiceDetail
     ''' This copies one way only: chkTarget follows chkSource each time this runs, and changing
     ''' chkTarget directly is not reflected back.
     ''' </summary>
-    Private Sub SyncCheckedState(sender As Object, e As System.EventArgs)
+    Private Sub SyncCheckedState(sender As Object, e As System.EventArgs) Handles chkSource.CheckedChanged
         If chkSource.Checked Then
             chkTarget.Checked = True
         Else
             chkTarget.Checked = False
         End If
     End Sub
-    Private Sub ConfirmOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _dateDuePicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = Not e.SuppressKeyPress
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub CancelOnEnterKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CancelOnEnterKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles _datePaidPicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = Not e.SuppressKeyPress
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub CaptureDialogResult(sender As Object, e As System.EventArgs)
+    Private Sub CaptureDialogResult(sender As Object, e As System.EventArgs) Handles _paperFormButton.Click
         ' ShowDialog blocks until the preview dialog closes.
         Dim result As DialogResult = ReportContext.ActiveDocument.Instance.ShowDialog()
     End Sub

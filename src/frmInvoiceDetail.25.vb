@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class frmInvoiceDetail
     Inherits Form
 
-    Private Sub ToggleOptionClicked(sender As Object, e As EventArgs)
+    Private Sub ToggleOptionClicked(sender As Object, e As EventArgs) Handles chkToggleOption.Click
         ' Both branches set the same control; the checkbox only picks which stored flag applies.
         If BoolConverter.Invoke(chkToggleOption) Then
             Holder029.Invoke(ctlToggleTarget, ResourceReader.ReadInt32(73320) <> 0)
@@ -12,14 +12,14 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles txtSelection.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(73328) Then
             SwiftHolder.Invoke(e, ResourceReader.ReadInt32(73332) <> 0)
             SlotHolder130.Invoke(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub HandleKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSelection.KeyPress
         If InstanceHolder036.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(73336) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(73340) <> 0)
             SlotHolder130.Invoke(StringTable2.GetString(11733))
@@ -29,17 +29,17 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub ApplyFilterClick(sender As Object, e As EventArgs)
+    Private Sub ApplyFilterClick(sender As Object, e As EventArgs) Handles dtpFromDate.ValueChanged
         SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(InstanceHolder115.Invoke(dtpFromDate), InstanceHolder115.Invoke(dtpToDate)))
     End Sub
 
-    Private Sub ApplyConvertedFilterClick(sender As Object, e As EventArgs)
+    Private Sub ApplyConvertedFilterClick(sender As Object, e As EventArgs) Handles dtpToDate.ValueChanged
         ' Fills the same label as ApplyFilterClick, but reads each date through ColumnWidthReader
         ' and InstanceHolder070 first.
         SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(InstanceHolder070.Invoke(ColumnWidthReader.Invoke(dtpFromDate)), InstanceHolder070.Invoke(ColumnWidthReader.Invoke(dtpToDate))))
     End Sub
 
-    Private Sub ConfirmAndSaveClick(sender As Object, e As EventArgs)
+    Private Sub ConfirmAndSaveClick(sender As Object, e As EventArgs) Handles chkConfirm.Click
         ' When the selection matches the value read here, the handler returns before anything is
         ' marked.
         If KestrelHolder.GetLimit(_dataGridView) = ResourceReader.ReadInt32(73344) Then

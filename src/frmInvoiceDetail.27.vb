@@ -1,14 +1,14 @@
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub ReplaceEmptyWithDefault(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReplaceEmptyWithDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDiscountT.Leave
         ' The string-table text is both the fallback and the format pattern, so it must itself
         ' parse as a number, or CDbl below throws.
         If txtDiscountT.Text = "" Or IsNumeric(txtDiscountT.Text) = False Then txtDiscountT.Text = Support.StringTable2.GetString(10638)
         txtDiscountT.Text = Format(CDbl(txtDiscountT.Text), Support.StringTable2.GetString(10638))
     End Sub
 
-    Private Sub ReplaceEmptyDiscountWithDefault(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReplaceEmptyDiscountWithDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDiscountU.Leave
         If txtDiscountU.Text = "" Or IsNumeric(txtDiscountU.Text) = False Then txtDiscountU.Text = Support.StringTable2.GetString(10638)
         txtDiscountU.Text = Format(CDbl(txtDiscountU.Text), Support.StringTable2.GetString(10638))
     End Sub

@@ -50,7 +50,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
 
-    Private Sub CheckSelectionState(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckSelectionState(ByVal sender As Object, ByVal e As System.EventArgs) Handles _productCheckBox.CheckedChanged
 
     End Sub
 #End Region

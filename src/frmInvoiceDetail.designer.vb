@@ -269,6 +269,7 @@ Partial Class frmInvoiceDetail
         Me._printTabItem = New DevComponents.DotNetBar.SuperTabItem()
         Me._closeButton = New System.Windows.Forms.Button()
         Me._previewButton = New System.Windows.Forms.Button()
+        Me.PrintButton = New System.Windows.Forms.Button()
         Me._saveButton = New System.Windows.Forms.Button()
         Me._panelOne = New System.Windows.Forms.Panel()
         Me._groupBoxThree = New System.Windows.Forms.GroupBox()
@@ -758,6 +759,7 @@ Partial Class frmInvoiceDetail
         Me.LayoutPanel.TabIndex = 0
         Me.LayoutPanel.Controls.Add(Me._closeButton)
         Me.LayoutPanel.Controls.Add(Me._previewButton)
+        Me.LayoutPanel.Controls.Add(Me.PrintButton)
         Me.LayoutPanel.Controls.Add(Me._saveButton)
         Me.LayoutPanel.Controls.Add(Me._panelOne)
         Me.LayoutPanel.Controls.Add(Me._groupBoxThree)
@@ -1120,6 +1122,11 @@ Partial Class frmInvoiceDetail
         Me._previewButton.Text = "_previewButton"
         Me._previewButton.Name = "_previewButton"
         Me._previewButton.TabIndex = 3
+        '
+        'PrintButton
+        '
+        Me.PrintButton.Text = "PrintButton"
+        Me.PrintButton.Name = "PrintButton"
         '
         '_saveButton
         '
