@@ -166,4 +166,77 @@ Partial Public Class frmInvoiceDetail
     Private Sub RemoveControl(ByVal form As frmInvoiceDetail)
         form._viewerOne.Document = Nothing
     End Sub
+
+    ''' <summary>
+    ''' The invoice's entries as the receipts read them: one row per line with its serial number,
+    ''' quantity, rate and amount.
+    ''' </summary>
+    Public Class InvoiceEntryDataTable
+        Inherits DataTable
+
+        Public Sub New()
+            Columns.Add("InvoiceSrNo", GetType(Integer))
+            Columns.Add("InvoiceQuantity", GetType(Decimal))
+            Columns.Add("InvoiceItemRate", GetType(Decimal))
+            Columns.Add("InvoiceItemAmount", GetType(Decimal))
+        End Sub
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As InvoiceEntryRow
+            Get
+                Return CType(Rows(index), InvoiceEntryRow)
+            End Get
+        End Property
+
+        Protected Overrides Function GetRowType() As Type
+            Return GetType(InvoiceEntryRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
+            Return New InvoiceEntryRow(builder)
+        End Function
+    End Class
+
+    Public Class InvoiceEntryRow
+        Inherits DataRow
+
+        Friend Sub New(ByVal builder As DataRowBuilder)
+            MyBase.New(builder)
+        End Sub
+
+        Public Property InvoiceSrNo As Integer
+            Get
+                Return CInt(Me("InvoiceSrNo"))
+            End Get
+            Set(ByVal value As Integer)
+                Me("InvoiceSrNo") = value
+            End Set
+        End Property
+
+        Public Property InvoiceQuantity As Decimal
+            Get
+                Return CDec(Me("InvoiceQuantity"))
+            End Get
+            Set(ByVal value As Decimal)
+                Me("InvoiceQuantity") = value
+            End Set
+        End Property
+
+        Public Property InvoiceItemRate As Decimal
+            Get
+                Return CDec(Me("InvoiceItemRate"))
+            End Get
+            Set(ByVal value As Decimal)
+                Me("InvoiceItemRate") = value
+            End Set
+        End Property
+
+        Public Property InvoiceItemAmount As Decimal
+            Get
+                Return CDec(Me("InvoiceItemAmount"))
+            End Get
+            Set(ByVal value As Decimal)
+                Me("InvoiceItemAmount") = value
+            End Set
+        End Property
+    End Class
 End Class
