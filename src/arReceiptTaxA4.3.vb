@@ -7,7 +7,7 @@ Partial Public Class arReceiptTaxA4
     ''' Fills one detail line from the invoice-detail screen's item grid. Every cell read uses
     ''' _lastRowIndex as the row, so report lines follow grid rows in order.
     ''' </summary>
-    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         ProtectedSelfHolder040.Invoke(Me.TextBox39, DayHolder.Execute(SelfHolder007.Execute(_invoiceNumber), StringTable2.GetString(3425)))
         Dim frm As frmInvoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
         Dim Invoice As frmInvoiceDetail

@@ -13,7 +13,7 @@ Partial Public Class arReceiptTaxA4
     ''' Reads everything from the active document's invoice form, so that form must be open when
     ''' this runs.
     ''' </summary>
-    Private Sub PopulateReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PopulateReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         ' When this check holds, the amount boxes, the note and the company address are blanked.
         ' The client, cheque and type labels keep what they had, and the logo, header, footer,
         ' date and layout steps below still run.

@@ -9,7 +9,6 @@ Partial Class frmCashToInvoice
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCashToInvoice))
         Dim GridLevelNode1 As DevExpress.XtraGrid.GridLevelNode = New DevExpress.XtraGrid.GridLevelNode()
         Me.MetroToolbar1 = New DevComponents.DotNetBar.Metro.MetroToolbar()
         Me.LabelX3 = New DevComponents.DotNetBar.LabelX()
@@ -87,7 +86,6 @@ Partial Class frmCashToInvoice
         'btnFindFirst
         '
         Me.btnFindFirst.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnFindFirst.Image = CType(resources.GetObject("btnFindFirst.Image"), System.Drawing.Image)
         Me.btnFindFirst.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFindFirst.Name = "btnFindFirst"
         Me.btnFindFirst.Text = "الاول"
@@ -96,7 +94,6 @@ Partial Class frmCashToInvoice
         'btnFindLast
         '
         Me.btnFindLast.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnFindLast.Image = CType(resources.GetObject("btnFindLast.Image"), System.Drawing.Image)
         Me.btnFindLast.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFindLast.Name = "btnFindLast"
         Me.btnFindLast.Text = "الاخير"
@@ -106,7 +103,6 @@ Partial Class frmCashToInvoice
         '
         Me.btnAdd.BeginGroup = True
         Me.btnAdd.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAdd.Image = CType(resources.GetObject("btnAdd.Image"), System.Drawing.Image)
         Me.btnAdd.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.Text = "جديد"
@@ -115,7 +111,6 @@ Partial Class frmCashToInvoice
         'btnEdit
         '
         Me.btnEdit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnEdit.Image = CType(resources.GetObject("btnEdit.Image"), System.Drawing.Image)
         Me.btnEdit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.Text = "تعديل"
@@ -124,7 +119,6 @@ Partial Class frmCashToInvoice
         'btnCancel
         '
         Me.btnCancel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnCancel.Image = CType(resources.GetObject("btnCancel.Image"), System.Drawing.Image)
         Me.btnCancel.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Text = "الغاء التعديل"
@@ -134,7 +128,6 @@ Partial Class frmCashToInvoice
         '
         Me.btnDelete.BeginGroup = True
         Me.btnDelete.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDelete.Image = CType(resources.GetObject("btnDelete.Image"), System.Drawing.Image)
         Me.btnDelete.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.Text = "حذف فاتورة"
@@ -143,7 +136,6 @@ Partial Class frmCashToInvoice
         'btnAddByCash
         '
         Me.btnAddByCash.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAddByCash.Image = CType(resources.GetObject("btnAddByCash.Image"), System.Drawing.Image)
         Me.btnAddByCash.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAddByCash.Name = "btnAddByCash"
         Me.btnAddByCash.Text = "اضافة حسب الحركات"
@@ -153,7 +145,6 @@ Partial Class frmCashToInvoice
         Me.btnSplit.BeginGroup = True
         Me.btnSplit.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnSplit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSplit.Image = CType(resources.GetObject("btnSplit.Image"), System.Drawing.Image)
         Me.btnSplit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSplit.Name = "btnSplit"
         Me.btnSplit.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnAddBySelectedRows, Me.btnAddByOpenOrders})
@@ -162,13 +153,11 @@ Partial Class frmCashToInvoice
         '
         'btnAddBySelectedRows
         '
-        Me.btnAddBySelectedRows.Image = CType(resources.GetObject("btnAddBySelectedRows.Image"), System.Drawing.Image)
         Me.btnAddBySelectedRows.Name = "btnAddBySelectedRows"
         Me.btnAddBySelectedRows.Text = "Add by selected rows"
         '
         'btnAddByOpenOrders
         '
-        Me.btnAddByOpenOrders.Image = CType(resources.GetObject("btnAddByOpenOrders.Image"), System.Drawing.Image)
         Me.btnAddByOpenOrders.Name = "btnAddByOpenOrders"
         Me.btnAddByOpenOrders.Text = "Add by open orders"
         '
@@ -176,7 +165,6 @@ Partial Class frmCashToInvoice
         '
         Me.btnSave.BeginGroup = True
         Me.btnSave.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
         Me.btnSave.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSave.Name = "btnSave"
         Me.btnSave.SubItemsExpandWidth = 14
@@ -187,7 +175,6 @@ Partial Class frmCashToInvoice
         '
         Me.btnPrint.BeginGroup = True
         Me.btnPrint.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnAttachment, Me.btnHistory})
@@ -198,14 +185,12 @@ Partial Class frmCashToInvoice
         'btnAttachment
         '
         Me.btnAttachment.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnAttachment.Image = CType(resources.GetObject("btnAttachment.Image"), System.Drawing.Image)
         Me.btnAttachment.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAttachment.Name = "btnAttachment"
         Me.btnAttachment.Text = "م.مرفقة"
         '
         'btnHistory
         '
-        Me.btnHistory.Image = CType(resources.GetObject("btnHistory.Image"), System.Drawing.Image)
         Me.btnHistory.Name = "btnHistory"
         Me.btnHistory.Text = "سجل العمليات"
         '
@@ -213,7 +198,6 @@ Partial Class frmCashToInvoice
         '
         Me.btnExit.BeginGroup = True
         Me.btnExit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnExit.Image = CType(resources.GetObject("btnExit.Image"), System.Drawing.Image)
         Me.btnExit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnExit.Name = "btnExit"
         Me.btnExit.Text = "خروج"
@@ -284,7 +268,6 @@ Partial Class frmCashToInvoice
         Me.Button4.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button4.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
-        Me.Button4.Image = CType(resources.GetObject("Button4.Image"), System.Drawing.Image)
         Me.Button4.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Button4.Location = New System.Drawing.Point(366, 16)
         Me.Button4.Name = "Button4"
@@ -385,7 +368,6 @@ Partial Class frmCashToInvoice
         Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(4, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(211, Byte), Integer))
         Me.Button2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button2.ForeColor = System.Drawing.Color.Black
-        Me.Button2.Image = CType(resources.GetObject("Button2.Image"), System.Drawing.Image)
         Me.Button2.Location = New System.Drawing.Point(-171, 13)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(3, 3)
@@ -436,7 +418,6 @@ Partial Class frmCashToInvoice
         Me.Controls.Add(Me.MetroToolbar1)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False

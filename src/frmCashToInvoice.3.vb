@@ -78,10 +78,10 @@ Partial Public Class frmCashToInvoice
         Return _cashInvoiceTable
     End Function
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles btnExit.Click
         Me.Dispose()
     End Sub
 
-    Private Sub OnFormClosed(sender As Object, e As EventArgs)
+    Private Sub OnFormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
     End Sub
 End Class

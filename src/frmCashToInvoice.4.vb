@@ -6,7 +6,7 @@ Imports DevExpress.Data
 Partial Public Class frmCashToInvoice
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ConvertCashToInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConvertCashToInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SplitsView.DoubleClick
         Dim billNumber As String
         Dim answer As Byte
         ' The same view check runs again after confirmation; when it matches, nothing in this
@@ -66,14 +66,14 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub RefreshView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Columns and summaries are set after binding, so they apply to the newly bound table.
         Support.GridBinder.Invoke(Splits, BuildInvoiceTable(Support.ConstantTable.ReadInt32(18460) <> 0, Support.ConstantTable.ReadInt32(18464)))
         ConfigureGridColumns()
         ConfigureGridSummaries()
     End Sub
 
-    Private Sub ConvertCashToInvoiceFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConvertCashToInvoiceFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddByCash.Click
         ' Same view check as the conversion itself, so a menu click on an empty state does
         ' nothing.
         If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
@@ -82,7 +82,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub FilterAmountKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterAmountKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
         ' The filter is applied only when both text checks on the box pass.
         Dim condition As Boolean = Support.SlotHolder106.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch)), "", Support.ConstantTable.ReadInt32(18472) <> 0) = Support.ConstantTable.ReadInt32(18476) Or Support.EmptyStringCheck.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch))) = Support.ConstantTable.ReadInt32(18480)
         If condition Then
@@ -103,7 +103,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub HandleEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SplitsView.KeyDown
         If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(18536) Then
             ConvertCashToInvoice(Support.ReportSourceResolver.Call(sender), e)
             ' The key event is marked only after the conversion call returns.
@@ -111,7 +111,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub ConfigureGroupFooterSummary(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ConfigureGroupFooterSummary(ByVal sender As Object, ByVal e As EventArgs) Handles chkGroupFooter.CheckedChanged
         If Support.PanelRegistry.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18544) Then
         Else
             Support.GridRefresher.Invoke(SplitsView)
@@ -125,7 +125,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub ConfigureDetailFooterSummary(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ConfigureDetailFooterSummary(ByVal sender As Object, ByVal e As EventArgs) Handles chkDetailFooter.CheckedChanged
         If Support.PanelRegistry.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18560) Then
         Else
             Support.GridRefresher.Invoke(SplitsView)

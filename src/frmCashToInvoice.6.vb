@@ -41,15 +41,15 @@ Partial Public Class frmCashToInvoice
 
     End Function
 
-    Private Sub ExportToFile_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ExportToFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrint.Click
 
         '/////////Button Click Event Code/////////
 
         Dim sfd As SaveFileDialog
-        If GridView1.RowCount = 0 Then Return
+        If SplitsView.RowCount = 0 Then Return
         sfd = New SaveFileDialog
         With sfd
-            If GridView1.RowCount < 1 Then
+            If SplitsView.RowCount < 1 Then
                 .FileName = "Sales Register"
             Else
                 .FileName = "Cash To Invoice Register"
@@ -74,7 +74,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub ConfirmAndPostInvoice_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ConfirmAndPostInvoice_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
 
         '/////////Button Click Event Code/////////
 
@@ -83,12 +83,12 @@ Partial Public Class frmCashToInvoice
         If TryCast(Splits.MainView, GridView).RowCount = 0 Then Return
         ' Only the first selected row is read, and its total is cut to a whole Long before the
         ' check below.
-        _lastCashAmount = CLng(GridView1.GetRowCellValue(GridView1.GetSelectedRows()(0), "Total Amount"))
+        _lastCashAmount = CLng(SplitsView.GetRowCellValue(SplitsView.GetSelectedRows()(0), "Total Amount"))
         ' A zero or negative total ends the click with no prompt.
         If IsNothing(_lastCashAmount) Or _lastCashAmount <= 0 Then
             Return
         End If
-        customerName = CStr(GridView1.GetRowCellValue(GridView1.GetSelectedRows()(0), "Customer"))
+        customerName = CStr(SplitsView.GetRowCellValue(SplitsView.GetSelectedRows()(0), "Customer"))
         ans = CByte(MessageBox.Show("Do you want to convert the cash bill of " & customerName & " to an invoice?", "Question", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1))
         If ans = DialogResult.Yes Then
             If TryCast(Splits.MainView, GridView).RowCount = 0 Then
@@ -102,7 +102,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub ValidateSelection_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ValidateSelection_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEdit.Click
 
         '/////////Button Click Event Code/////////
 
@@ -110,7 +110,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub HandleKeyDownCommand(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDownCommand(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DateTimePicker1.KeyDown
 
         '/////////Function Call Event Code/////////
 
@@ -121,7 +121,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub HandleKeyUpCommand(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyUpCommand(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Splits.KeyUp
 
         '/////////Function Call Event Code/////////
 

@@ -44,7 +44,7 @@ Partial Class frmInvoiceDetail
                     With My.Forms.frmInvoiceMain
                         ' The id is column 0 of the focused row. An empty cell becomes "" through
                         ' CStr, and CLng then throws InvalidCastException.
-                        _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                        _invoiceId = CLng(CStr(.dgv.GetRowCellValue(.dgv.FocusedRowHandle, .dgv.Columns(0))))
                     End With
                     Me.Refresh()
                     btnNew.Enabled = True
@@ -52,7 +52,7 @@ Partial Class frmInvoiceDetail
                 End If
             Else
                 With My.Forms.frmInvoiceMain
-                    _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                    _invoiceId = CLng(CStr(.dgv.GetRowCellValue(.dgv.FocusedRowHandle, .dgv.Columns(0))))
                 End With
                 Me.Refresh()
                 btnNew.Enabled = True
@@ -61,7 +61,7 @@ Partial Class frmInvoiceDetail
         ElseIf DatabaseModule.IsExported Then
             _isAdding = False
             With My.Forms.frmQuotationToInvoice
-                _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                _invoiceId = CLng(CStr(.GridView9.GetRowCellValue(.GridView9.FocusedRowHandle, .GridView9.Columns(0))))
             End With
             btnNew.Enabled = False
             btnNew.Visible = False
@@ -73,7 +73,7 @@ Partial Class frmInvoiceDetail
         ElseIf DatabaseModule.IsFiltered Then
             _isAdding = False
             With My.Forms.frmCashToInvoice
-                _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                _invoiceId = CLng(CStr(.SplitsView.GetRowCellValue(.SplitsView.FocusedRowHandle, .SplitsView.Columns(0))))
             End With
             btnNew.Enabled = False
             btnNew.Visible = False

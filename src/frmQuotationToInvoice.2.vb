@@ -8,7 +8,7 @@ Imports Support
 Partial Public Class frmQuotationToInvoice
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub HandleActionClick(sender As Object, e As EventArgs)
+    Private Sub HandleActionClick(sender As Object, e As EventArgs) Handles chkAircraftOrder.Click
         Dim chk As Boolean
         chk = CheckEdit_IsSONeeded(chkAircraftOrder.Checked)
     End Sub

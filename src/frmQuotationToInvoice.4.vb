@@ -73,11 +73,11 @@ Partial Public Class frmQuotationToInvoice
         Return _dataTable
     End Function
 
-    Private Sub CloseForm(sender As Object, e As EventArgs)
+    Private Sub CloseForm(sender As Object, e As EventArgs) Handles btnClose.Click
         Me.Dispose()
     End Sub
 
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
 End Class

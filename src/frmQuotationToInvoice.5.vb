@@ -9,7 +9,7 @@ Imports Support
 Partial Public Class frmQuotationToInvoice
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ConvertQuotationToInvoice2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConvertQuotationToInvoice2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridView9.DoubleClick
         If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then Exit Sub
         _invoiceTotal = CLng(GridView9.GetRowCellValue(GridView9.GetSelectedRows()(0), StringTable2.GetString(205762)))
         ' Only a positive total goes on to the prompt. A zero or negative total exits silently.
@@ -52,18 +52,18 @@ Partial Public Class frmQuotationToInvoice
         End If
     End Sub
 
-    Private Sub SaveQuotationClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveQuotationClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         gridMaterielInfo.DataSource = BuildInvoiceTable(False, 0)
         ConfigureQuotationGrid()
         ConfigureGridSummaries()
     End Sub
 
-    Private Sub ConvertButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConvertButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvert.Click
         If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then Exit Sub
         ConvertQuotationToInvoice2(sender, e)
     End Sub
 
-    Private Sub OnQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQuantity.KeyPress
         ' If the box is empty, Enter is ignored and the grid is not rebuilt.
         If CStr(txtQuantity.EditValue) = "" Or Len(CStr(txtQuantity.EditValue)) = 0 Then Exit Sub
         If e.KeyChar = Chr(13) Then
@@ -78,14 +78,14 @@ Partial Public Class frmQuotationToInvoice
         End If
     End Sub
 
-    Private Sub OnConvertKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnConvertKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GridView9.KeyDown
         If e.KeyCode = Keys.Enter Then
             ConvertQuotationToInvoice2(sender, e)
             e.Handled = True
         End If
     End Sub
 
-    Private Sub OnItemSelectedPopulate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnItemSelectedPopulate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridView9.Click
         If GridView9.RowCount = 0 Then Exit Sub
         GridView9.PopulateColumns()
         GridView9.GroupSummary.Clear()
@@ -95,7 +95,7 @@ Partial Public Class frmQuotationToInvoice
         GridView9.Columns(StringTable2.GetString(121719)).Visible = False
     End Sub
 
-    Private Sub ConfigureGroupSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConfigureGroupSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
         If GridView9.RowCount = 0 Then Exit Sub
         GridView9.PopulateColumns()
         GridView9.GroupSummary.Clear()

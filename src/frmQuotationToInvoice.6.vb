@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmQuotationToInvoice
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ExportInvoiceFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportInvoiceFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim objdlgsave As SaveFileDialog
         If GridView9.RowCount = 0 Then
         Else
@@ -36,7 +36,7 @@ Partial Public Class frmQuotationToInvoice
         End If
     End Sub
 
-    Private Sub ConvertQuotationToInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConvertQuotationToInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim strQuotationNo As String
         Dim yes As Byte
         If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then
@@ -64,12 +64,12 @@ Partial Public Class frmQuotationToInvoice
         End If
     End Sub
 
-    Private Sub CheckQuotationStatus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckQuotationStatus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnView.Click
         If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then
         End If
     End Sub
 
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpOrderDate.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Stops the Enter from reaching the control, then Tab moves focus to the next field.
             e.SuppressKeyPress = True
@@ -77,7 +77,7 @@ Partial Public Class frmQuotationToInvoice
         End If
     End Sub
 
-    Private Sub HandleKeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpDueDate.KeyUp
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             SendKeys.Send("{TAB}")
