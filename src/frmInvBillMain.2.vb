@@ -10,7 +10,7 @@ Partial Public Class frmInvBillMain
     Friend WithEvents DateBeginPicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateBeginLabel As System.Windows.Forms.Label
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If DatabaseModule.IsUpdating Then
             ' The grid is rebuilt only while IsUpdating is set.
             Me.gridBillDetails.DataSource = Me.BuildInvoiceTable(False, DatabaseModule.LongValue)
@@ -24,12 +24,12 @@ Partial Public Class frmInvBillMain
         DatabaseModule.IsUpdating = False
     End Sub
 
-    Private Overloads Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Overloads Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         tlt.Hide(Me)
         Common.DrtDataBaseInfo.checkform_inslist(Me)
     End Sub
 
-    Private Sub OnMainKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnMainKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim key As Keys = e.KeyCode
         ' Keys.Add, Keys.Subtract and Keys.Divide are the numeric keypad keys, so the main-row
         ' plus, minus and slash keys do not trigger these actions.
@@ -38,7 +38,7 @@ Partial Public Class frmInvBillMain
         ElseIf key = Keys.Subtract Then
             Me.OnProcessBills(sender, e)
         ElseIf key = Keys.Divide Then
-            Me.HandleSaveClick(sender, e)
+            Me.OnSaveClick(sender, e)
         ElseIf key = Keys.F12 Then
             ' Suppressing the key press keeps F12 from reaching the focused control.
             e.SuppressKeyPress = True
@@ -48,9 +48,9 @@ Partial Public Class frmInvBillMain
         End If
     End Sub
 
-    Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Me.lblTitle.Font = New Font(Common.FontNormal.FontFamily, 12, FontStyle.Bold, GraphicsUnit.Point, CType(163, Byte))
+        Me.lblScreenHeader.Font = New Font(Common.FontNormal.FontFamily, 12, FontStyle.Bold, GraphicsUnit.Point, CType(163, Byte))
         Me.ShowInTaskbar = False
         ' OnMainKeyDown depends on this to see keys before the focused child control does.
         Me.KeyPreview = True
@@ -61,6 +61,6 @@ Partial Public Class frmInvBillMain
         Me.txtSearch.Text = ""
         Dim isChang As Boolean = currencyObject.ChangeCurrency(Me.DrtCurrency, False)
         Me.ConfigureGridColumns()
-        Me.InvoiceDatePicker.Value = DateTime.Today
+        Me.dtmBillDate.Value = DateTime.Today
     End Sub
 End Class

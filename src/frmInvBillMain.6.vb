@@ -22,32 +22,32 @@ Partial Public Class frmInvBillMain
         ' the bound data.
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
-        lColumn.SummaryItem.DisplayFormat = lgc.getMsg(31518)
+        lColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
         Dim oColumn As DevExpress.XtraGrid.GridGroupSummaryItem = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "Num"), DevExpress.XtraGrid.GridGroupSummaryItem)
 
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
         lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName("AmountTotal")
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
-        lColumn.SummaryItem.DisplayFormat = lgc.getMsg(99053)
+        lColumn.SummaryItem.DisplayFormat = StringTable2.GetString(99053)
 
         oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "AmountTotal"), DevExpress.XtraGrid.GridGroupSummaryItem)
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
 
-        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName(lgc.getMsg(85296))
+        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName(StringTable2.GetString(85296))
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
-        lColumn.SummaryItem.DisplayFormat = lgc.getMsg(99090)
-        oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, lgc.getMsg(85296)), DevExpress.XtraGrid.GridGroupSummaryItem)
+        lColumn.SummaryItem.DisplayFormat = StringTable2.GetString(99090)
+        oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, StringTable2.GetString(85296)), DevExpress.XtraGrid.GridGroupSummaryItem)
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
 
         lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName("NumberBill")
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
-        lColumn.SummaryItem.DisplayFormat = lgc.getMsg(31559)
+        lColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
         oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "NumberBill"), DevExpress.XtraGrid.GridGroupSummaryItem)
     End Sub
-    Private Sub OnFormLoad2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Call EditToolBar(Me)
     End Sub
     Private Sub OnEnterKeyPressed(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -74,14 +74,14 @@ Partial Public Class frmInvBillMain
     End Sub
     Private Sub OnIdleEvent(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub OnRefreshRequested(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshRequested(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
 
         If AppFlags.IsQuietMode Then
-            DatabaseModule.SqlText = lgc.getMsg(99131)
+            DatabaseModule.SqlText = StringTable2.GetString(99131)
             ' In quiet mode, more than one counted row shows a message and returns without opening
             ' the detail.
-            If GroupBillRowCount(_database, DatabaseModule.SqlText) > 1 Then
-                Dim lResult As DialogResult = MessageBox.Show(lgc.getMsg(73233), lgc.getMsg(9311), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+            If _database.RecordCount(DatabaseModule.SqlText) > 1 Then
+                Dim lResult As DialogResult = MessageBox.Show(StringTable2.GetString(73233), StringTable2.GetString(9311), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                 Exit Sub
             End If
         End If
@@ -91,17 +91,17 @@ Partial Public Class frmInvBillMain
         DatabaseModule.IsUpdating = False
         Call ShowBillDetail()
     End Sub
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
         Call ConfigureGridColumns()
         Me.Refresh()
     End Sub
-    Private Sub OnProcessBills(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnProcessBills(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If TryCast(Me.gridBillDetails.MainView, GridView).RowCount = 0 Then
         Else
             Try
                 ' Any failure reading or converting the cell goes to the Catch, and nothing opens.
-                _lastBillCount = CLng(Me.gridViewBillDetails.GetRowCellValue(Me.gridViewBillDetails.FocusedRowHandle, Me.gridViewBillDetails.Columns.ColumnByFieldName(lgc.getMsg(96471))))
+                _lastBillCount = CLng(Me.gridViewBillDetails.GetRowCellValue(Me.gridViewBillDetails.FocusedRowHandle, Me.gridViewBillDetails.Columns.ColumnByFieldName(StringTable2.GetString(96471))))
                 ' Only a positive value in the focused row opens the detail.
                 If IsNothing(_lastBillCount) Or (_lastBillCount > 0) = False Then
                     Exit Sub
@@ -121,37 +121,37 @@ Partial Public Class frmInvBillMain
         End If
     End Sub
 
-    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
         ' Blank or non-string search text ignores every key, Enter included.
-        If Trim(Me.tNomTiers.Text) = "" Or IsString(Trim(Me.tNomTiers.Text)) = False Then
+        If Trim(Me.txtSearch.Text) = "" Or IsString(Trim(Me.txtSearch.Text)) = False Then
         Else
             If e.KeyChar = ChrW(13) Then
                 ' Marking Enter handled keeps it from reaching the text box.
                 e.Handled = True
-                Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(232), "")
-                Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(10647), "")
-                Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(10650), "")
+                Me.txtSearch.Text = Replace(Trim(Me.txtSearch.Text), StringTable2.GetString(232), "")
+                Me.txtSearch.Text = Replace(Trim(Me.txtSearch.Text), StringTable2.GetString(10647), "")
+                Me.txtSearch.Text = Replace(Trim(Me.txtSearch.Text), StringTable2.GetString(10650), "")
                 Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
                 Call ConfigureGridColumns()
                 Me.Refresh()
             End If
         End If
     End Sub
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBillNb.KeyDown
         If e.KeyCode = Keys.Enter Then
             Call Me.OnEnterKeyPressed(sender, e)
             ' SuppressKeyPress also keeps KeyPress from being raised for this Enter.
             e.SuppressKeyPress = True
         End If
     End Sub
-    Private Sub OnReloadClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReloadClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         Me.gridViewBillDetails.ClearGrouping()
         Me.gridViewBillDetails.GroupSummary.Clear()
         Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
         Call ConfigureGridColumns()
         Me.Refresh()
         ' This runs after ConfigureGridColumns, so hiding the column is the last setting applied.
-        Me.gridViewBillDetails.Columns.ColumnByFieldName(lgc.getMsg(87861)).Visible = False
+        Me.gridViewBillDetails.Columns.ColumnByFieldName(StringTable2.GetString(87861)).Visible = False
     End Sub
 
 End Class

@@ -6,7 +6,7 @@ Imports Support
 Partial Public Class frmInvBillMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub ConfigureGroupSummaries(sender As Object, e As EventArgs)
+    Private Sub ConfigureGroupSummaries(sender As Object, e As EventArgs) Handles btnItemGroupDateInvoice.Click
 
         Dim msg As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         Dim item As GridGroupSummaryItem

@@ -4,14 +4,14 @@ Partial Public Class frmInvBillMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Reloads the invoice grid for the range in dteFromDate and dteToDate. Any exception is
+    ''' Reloads the invoice grid for the range in dtpDateBegin and dtpDateEnd. Any exception is
     ''' shown in a message box and the form stays open.
     ''' </summary>
-    Private Sub OnFormLoad3(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad3(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchDate.Click
         Dim nIndex01 As Long
         Dim grvDetailView As DevExpress.XtraGrid.Views.Grid.GridView
 
-        DatabaseModule.SqlText = "select * from " & RecordStore.Defaults.InvoiceTable.ToString() & "" & Me.FormatDateForSql(dteFromDate.EditValue) & "" & Me.FormatDateForSql(dteToDate.EditValue) & ""
+        DatabaseModule.SqlText = "select * from " & RecordStore.Defaults.InvoiceTable.ToString() & "" & StringDateHelpers.FormatDateLong(dtpDateBegin.Value) & "" & StringDateHelpers.FormatDateLong(dtpDateEnd.Value) & ""
 
         Try
             ' Old columns and data are cleared first so indexes 0 to 8 refer to this load's
@@ -25,13 +25,13 @@ Partial Public Class frmInvBillMain
                 DatabaseModule.Connection.Open()
             End If
 
-            nIndex01 = _database.GetSingleValue_II(DatabaseModule.SqlText, "fk_gdn_invoice_mst_id", gridBillDetails)
+            nIndex01 = _database.DataSetBound(DatabaseModule.SqlText, "fk_gdn_invoice_mst_id", gridBillDetails)
 
             ' A zero result blanks the label rather than showing a count.
             If nIndex01 <> 0 Then
-                lblTotalRecords.Text = "" & Format(nIndex01, "") & ""
+                lblRecordCount.Text = "" & Format(nIndex01, "") & ""
             Else
-                lblTotalRecords.Text = ""
+                lblRecordCount.Text = ""
             End If
 
             ' Columns are set by position, so the query must return at least nine columns in

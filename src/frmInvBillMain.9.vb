@@ -3,7 +3,7 @@ Imports DevExpress.XtraPrinting
 Partial Public Class frmInvBillMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub ExportBill(sender As Object, e As EventArgs)
+    Private Sub ExportBill(sender As Object, e As EventArgs) Handles btnGenerateRecFacture.Click
         If gridViewBillDetails.RowCount = 0 Then
 
             Return
@@ -50,7 +50,7 @@ Partial Public Class frmInvBillMain
     Private Sub OnPlaceholderClick(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub ProcessRowIndexes(sender As Object, e As EventArgs)
+    Private Sub ProcessRowIndexes(sender As Object, e As EventArgs) Handles btnPrintBill.Click
         If gridViewBillDetails.RowCount = 0 Then
 
             Return
@@ -86,21 +86,21 @@ Partial Public Class frmInvBillMain
                 If rowHandle >= 0 Then IdFactura = CLng(gridViewBillDetails.GetRowCellValue(rowHandle, "Id"))
                 Dim sstr As String = "Tipareste_Serie_OPF " & IdFactura
                 ' The second procedure runs only when the first load succeeds.
-                If (_database.LoadDatafromDataBase(sstr)) Then
+                If (_database.DoSQL(sstr)) Then
                     sstr = "Tipareste_Serie_OPF_doc " & IdFactura
-                    _database.LoadDatafromDataBase(sstr)
+                    _database.DoSQL(sstr)
                 End If
                 ' The row leaves the grid whether or not the procedures succeeded, so lblTotal
                 ' shows the rows still to print.
                 gridViewBillDetails.DeleteRow(rowHandle)
-                lblTotal.Text = "" & gridViewBillDetails.RowCount & ""
+                lblRecordCount.Text = "" & gridViewBillDetails.RowCount & ""
 
             Next
             gridViewBillDetails.EndUpdate()
         End If
     End Sub
 
-    Private Sub HandleGridMouseDown(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleGridMouseDown(ByVal sender As Object, ByVal e As EventArgs) Handles gridViewBillDetails.MouseDown
         If TryCast(gridBillDetails.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then
 
             Return
@@ -132,7 +132,7 @@ Partial Public Class frmInvBillMain
 
     End Sub
 
-    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles dtpDateBegin.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Stops Enter from reaching the control itself.
             e.SuppressKeyPress = True
@@ -141,7 +141,7 @@ Partial Public Class frmInvBillMain
 
     End Sub
 
-    Private Sub HandleShortcutKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleShortcutKeyDown(sender As Object, e As KeyEventArgs) Handles dtpDateEnd.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             SendKeys.Send("")

@@ -3,6 +3,7 @@ Partial Class frmInvBillMain
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
         Dim GridLevelNode1 As DevExpress.XtraGrid.GridLevelNode = New DevExpress.XtraGrid.GridLevelNode()
         Me.mtlbrPosMaintenance = New DevComponents.DotNetBar.Metro.MetroToolbar()
         Me.lblScreenHeader = New DevComponents.DotNetBar.LabelX()
@@ -39,7 +40,21 @@ Partial Class frmInvBillMain
         Me.lblClient = New System.Windows.Forms.Label()
         Me.lblItem = New System.Windows.Forms.Label()
         Me.txtBillNb = New System.Windows.Forms.TextBox()
+        Me.btnItemGroupDateInvoice = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnGenerateRecFacture = New DevComponents.DotNetBar.ButtonItem()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.dtpDateBegin = New System.Windows.Forms.DateTimePicker()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.dtpDateEnd = New System.Windows.Forms.DateTimePicker()
+        Me.btnSearchDate = New System.Windows.Forms.Button()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.txtSearch = New System.Windows.Forms.TextBox()
+        Me.lblRecordCount = New System.Windows.Forms.Label()
+        Me.DrtCurrency = New System.Windows.Forms.Label()
+        Me.tlt = New System.Windows.Forms.ToolTip(Me._components)
         Me.mtlbrPosMaintenance.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
         Me.gbBillMaster.SuspendLayout()
         Me.gbBillDetailList.SuspendLayout()
         CType(Me.gridBillDetails, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -58,7 +73,7 @@ Partial Class frmInvBillMain
         Me.mtlbrPosMaintenance.Expanded = False
         Me.mtlbrPosMaintenance.Font = New System.Drawing.Font("Segoe UI", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.mtlbrPosMaintenance.ForeColor = System.Drawing.Color.Black
-        Me.mtlbrPosMaintenance.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnNew, Me.btnEdit, Me.btnSearchClient, Me.btnSearchItem, Me.btnQtyPrice, Me.btnSave, Me.btnRefresh, Me.btnNavigate, Me.btnPrint, Me.btnPrintMenu, Me.btnOther, Me.btnClose})
+        Me.mtlbrPosMaintenance.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnNew, Me.btnEdit, Me.btnSearchClient, Me.btnSearchItem, Me.btnQtyPrice, Me.btnSave, Me.btnRefresh, Me.btnItemGroupDateInvoice, Me.btnNavigate, Me.btnPrint, Me.btnPrintMenu, Me.btnGenerateRecFacture, Me.btnOther, Me.btnClose})
         Me.mtlbrPosMaintenance.LicenseKey = "YOUR-LICENSE-KEY"
         Me.mtlbrPosMaintenance.Location = New System.Drawing.Point(2, 2)
         Me.mtlbrPosMaintenance.Name = "mtlbrPosMaintenance"
@@ -133,6 +148,13 @@ Partial Class frmInvBillMain
         Me.btnRefresh.Text = "Refresh"
         Me.btnRefresh.Visible = False
         '
+        'btnItemGroupDateInvoice
+        '
+        Me.btnItemGroupDateInvoice.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnItemGroupDateInvoice.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.btnItemGroupDateInvoice.Name = "btnItemGroupDateInvoice"
+        Me.btnItemGroupDateInvoice.Text = "Group by date"
+        '
         'btnNavigate
         '
         Me.btnNavigate.AutoExpandOnClick = True
@@ -200,6 +222,14 @@ Partial Class frmInvBillMain
         Me.btnPrintItemBarcode.GlobalItem = False
         Me.btnPrintItemBarcode.Name = "btnPrintItemBarcode"
         Me.btnPrintItemBarcode.Text = "Item Bar"
+        '
+        'btnGenerateRecFacture
+        '
+        Me.btnGenerateRecFacture.BeginGroup = True
+        Me.btnGenerateRecFacture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnGenerateRecFacture.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.btnGenerateRecFacture.Name = "btnGenerateRecFacture"
+        Me.btnGenerateRecFacture.Text = "PDF"
         '
         'btnOther
         '
@@ -405,11 +435,105 @@ Partial Class frmInvBillMain
         Me.txtBillNb.Size = New System.Drawing.Size(102, 32)
         Me.txtBillNb.TabIndex = 5
         '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.dtpDateBegin)
+        Me.GroupBox1.Controls.Add(Me.Label3)
+        Me.GroupBox1.Controls.Add(Me.dtpDateEnd)
+        Me.GroupBox1.Controls.Add(Me.btnSearchDate)
+        Me.GroupBox1.Controls.Add(Me.Label12)
+        Me.GroupBox1.Controls.Add(Me.txtSearch)
+        Me.GroupBox1.Controls.Add(Me.lblRecordCount)
+        Me.GroupBox1.Controls.Add(Me.DrtCurrency)
+        Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.GroupBox1.Location = New System.Drawing.Point(0, 543)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(1079, 60)
+        Me.GroupBox1.TabIndex = 53
+        Me.GroupBox1.TabStop = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(8, 24)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(45, 21)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "From"
+        '
+        'dtpDateBegin
+        '
+        Me.dtpDateBegin.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpDateBegin.Location = New System.Drawing.Point(60, 20)
+        Me.dtpDateBegin.Name = "dtpDateBegin"
+        Me.dtpDateBegin.Size = New System.Drawing.Size(130, 29)
+        Me.dtpDateBegin.TabIndex = 1
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(200, 24)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(26, 21)
+        Me.Label3.TabIndex = 2
+        Me.Label3.Text = "To"
+        '
+        'dtpDateEnd
+        '
+        Me.dtpDateEnd.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpDateEnd.Location = New System.Drawing.Point(235, 20)
+        Me.dtpDateEnd.Name = "dtpDateEnd"
+        Me.dtpDateEnd.Size = New System.Drawing.Size(130, 29)
+        Me.dtpDateEnd.TabIndex = 3
+        '
+        'btnSearchDate
+        '
+        Me.btnSearchDate.Location = New System.Drawing.Point(375, 18)
+        Me.btnSearchDate.Name = "btnSearchDate"
+        Me.btnSearchDate.Size = New System.Drawing.Size(90, 32)
+        Me.btnSearchDate.TabIndex = 4
+        Me.btnSearchDate.Text = "Show"
+        Me.btnSearchDate.UseVisualStyleBackColor = True
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(480, 24)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(60, 21)
+        Me.Label12.TabIndex = 5
+        Me.Label12.Text = "Search"
+        '
+        'txtSearch
+        '
+        Me.txtSearch.Location = New System.Drawing.Point(545, 20)
+        Me.txtSearch.Name = "txtSearch"
+        Me.txtSearch.Size = New System.Drawing.Size(220, 29)
+        Me.txtSearch.TabIndex = 6
+        '
+        'lblRecordCount
+        '
+        Me.lblRecordCount.AutoSize = True
+        Me.lblRecordCount.Location = New System.Drawing.Point(780, 24)
+        Me.lblRecordCount.Name = "lblRecordCount"
+        Me.lblRecordCount.Size = New System.Drawing.Size(0, 21)
+        Me.lblRecordCount.TabIndex = 7
+        '
+        'DrtCurrency
+        '
+        Me.DrtCurrency.AutoSize = True
+        Me.DrtCurrency.Location = New System.Drawing.Point(980, 24)
+        Me.DrtCurrency.Name = "DrtCurrency"
+        Me.DrtCurrency.Size = New System.Drawing.Size(0, 21)
+        Me.DrtCurrency.TabIndex = 8
+        '
         'frmInvBillMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(1079, 543)
+        Me.ClientSize = New System.Drawing.Size(1079, 603)
+        Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.gbBillMaster)
         Me.Controls.Add(Me.mtlbrPosMaintenance)
         Me.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -418,6 +542,8 @@ Partial Class frmInvBillMain
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "POS daily bills"
         Me.mtlbrPosMaintenance.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
         Me.gbBillMaster.ResumeLayout(False)
         Me.gbBillMaster.PerformLayout()
         Me.gbBillDetailList.ResumeLayout(False)
@@ -461,4 +587,7 @@ Partial Class frmInvBillMain
     Friend WithEvents lblClient As System.Windows.Forms.Label
     Friend WithEvents lblItem As System.Windows.Forms.Label
     Friend WithEvents txtBillNb As System.Windows.Forms.TextBox
+    Friend WithEvents btnGenerateRecFacture As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents DrtCurrency As System.Windows.Forms.Label
+    Friend WithEvents tlt As System.Windows.Forms.ToolTip
 End Class

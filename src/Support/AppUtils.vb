@@ -81,5 +81,21 @@ Friend Module AppUtils
         Dim rows() As DataRow = table.Select(criteria)
         If rows.Length > 0 Then combo.Text = CStr(rows(0)(fieldName))
     End Sub
+
+    ''' <summary>
+    ''' True when the text is a name rather than a number.
+    ''' </summary>
+    Friend Function IsString(ByVal text As String) As Boolean
+        Return Not IsNumeric(text)
+    End Function
+
+    ''' <summary>
+    ''' The text as a whole number; text that is no number gives the default.
+    ''' </summary>
+    Friend Function ConvertToIntergerPipo(ByVal text As String, ByVal defaultValue As Integer) As Integer
+        Dim value As Integer
+        If Integer.TryParse(text, value) Then Return value
+        Return defaultValue
+    End Function
 End Module
 End Namespace

@@ -53,6 +53,8 @@ Namespace Global.Support
             ''' <summary>The till shift and the store whose cash sales the cash list shows.</summary>
             Public CurrentShift As Integer
             Public StoreID As Integer
+            ''' <summary>The table whose invoice bills the bill list reads by date.</summary>
+            Public InvoiceTable As String
             ''' <summary>The barcode label settings read from the database before labels print.</summary>
             Public BarcodeSettings As String
             ''' <summary>The logo's file name, under the program's data folder.</summary>

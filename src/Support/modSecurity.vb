@@ -42,4 +42,16 @@ Module modSecurity
     Friend Function GU(ByVal columnName As String, ByVal row As DataGridViewRow) As Object
         Return row.Cells(columnName).Value
     End Function
+
+    ''' <summary>
+    ''' Enables each toolbar button of the window as the signed-in user's rights allow the action
+    ''' that the button names.
+    ''' </summary>
+    Friend Sub EditToolBar(ByVal window As Form)
+        For Each bar As DevComponents.DotNetBar.Metro.MetroToolbar In window.Controls.OfType(Of DevComponents.DotNetBar.Metro.MetroToolbar)()
+            For Each item As DevComponents.DotNetBar.BaseItem In bar.Items
+                item.Enabled = SecurityActionAllowed(window.Name, item.Name)
+            Next
+        Next
+    End Sub
 End Module
