@@ -80,14 +80,14 @@ Partial Public Class frmReceivedDetail
         End If
     End Function
 
-    Private Sub OnCloseButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnCloseButtonClick(sender As Object, e As EventArgs) Handles btnClose.Click
         FormCloser.Invoke(Me)
     End Sub
 
     ''' <summary>
     ''' Both branches toggle the same column. Totals are recomputed after either one.
     ''' </summary>
-    Private Sub OnPaperCheckChanged(sender As Object, e As EventArgs)
+    Private Sub OnPaperCheckChanged(sender As Object, e As EventArgs) Handles chkPaper.CheckedChanged
         If BoolConverter.Invoke(chkPaper) Then
             MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119776) <> 0)
         Else
@@ -96,7 +96,7 @@ Partial Public Class frmReceivedDetail
         CalculateReceivedTotals()
     End Sub
 
-    Private Sub OnTemplateChanged(sender As Object, e As EventArgs)
+    Private Sub OnTemplateChanged(sender As Object, e As EventArgs) Handles chkTemplate.CheckedChanged
         ' Both columns are switched together in each branch, so keep the pairs in step.
         If BatchHolder2.Invoke(chkTemplate) Then
             MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119784) <> 0)
@@ -108,7 +108,7 @@ Partial Public Class frmReceivedDetail
         CalculateReceivedTotals()
     End Sub
 
-    Private Sub OnDescriptionKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnDescriptionKeyDown(sender As Object, e As KeyEventArgs) Handles txtDetail.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(119800) Then
             StockTracker2.Invoke(e, ResourceReader.ReadInt32(119804) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
@@ -117,7 +117,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub OnModeIndexChanged(sender As Object, e As EventArgs)
+    Private Sub OnModeIndexChanged(sender As Object, e As EventArgs) Handles cboReceiveMode.SelectedIndexChanged
         ' Modes 0 to 2 share one value. Any index other than 0 to 3 leaves the field untouched,
         ' but totals are still recomputed.
         Select Case ReceiptHolder.Invoke(cboReceiveMode)
@@ -129,7 +129,7 @@ Partial Public Class frmReceivedDetail
         CalculateReceivedTotals()
     End Sub
 
-    Private Sub OnAddEmployeeClick(sender As Object, e As EventArgs)
+    Private Sub OnAddEmployeeClick(sender As Object, e As EventArgs) Handles btnEmployee.Click
         ' UserName is the channel the employee dialog uses to return a pick. It is cleared first
         ' so a value left over from an earlier use is not taken as this selection.
         DatabaseModule.UserName = ""
@@ -149,7 +149,7 @@ Partial Public Class frmReceivedDetail
     ''' The five key-press handlers share one pattern. A change to one should be made to all of
     ''' them.
     ''' </summary>
-    Private Sub OnKeyPressAmount(sender As Object, e As KeyPressEventArgs)
+    Private Sub OnKeyPressAmount(sender As Object, e As KeyPressEventArgs) Handles txtReceiveValue.KeyPress
         If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119840) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119844) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
@@ -158,7 +158,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub OnKeyPressQuantity(sender As Object, e As KeyPressEventArgs)
+    Private Sub OnKeyPressQuantity(sender As Object, e As KeyPressEventArgs) Handles txtQty.KeyPress
         If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119852) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119856) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
@@ -167,7 +167,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub OnKeyPressRate(sender As Object, e As KeyPressEventArgs)
+    Private Sub OnKeyPressRate(sender As Object, e As KeyPressEventArgs) Handles txtReceivedRate.KeyPress
         If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119864) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119868) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
@@ -176,7 +176,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub OnKeyPressTotal(sender As Object, e As KeyPressEventArgs)
+    Private Sub OnKeyPressTotal(sender As Object, e As KeyPressEventArgs) Handles txtNetTotal.KeyPress
         If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119876) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119880) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
@@ -185,7 +185,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub OnKeyPressTax(sender As Object, e As KeyPressEventArgs)
+    Private Sub OnKeyPressTax(sender As Object, e As KeyPressEventArgs) Handles txtVatRate.KeyPress
         If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119888) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119892) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))

@@ -5,7 +5,7 @@ Partial Public Class frmReceivedDetail
 
 #Region "Save Events"
 
-    Private Sub OnSaveClicked(sender As Object, e As EventArgs)
+    Private Sub OnSaveClicked(sender As Object, e As EventArgs) Handles btnSave.Click
         ' VB's Or does not short-circuit, so all three checks on txtReceivedID run every time,
         ' even after the first one has already marked it invalid.
         Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedID), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or Holder011.Execute(Holder045.Invoke(txtReceivedID)) Or ReportExporter.Invoke(Holder045.Invoke(txtReceivedID)) = ResourceReader.ReadInt32(120108)
@@ -65,7 +65,7 @@ Partial Public Class frmReceivedDetail
     ''' LoginValidator is called for every key press, either with the configured value or with the
     ''' result for that character.
     ''' </summary>
-    Private Sub OnKeyPressDigitsOnly(sender As Object, e As KeyPressEventArgs)
+    Private Sub OnKeyPressDigitsOnly(sender As Object, e As KeyPressEventArgs) Handles txtReceivedID.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120136) Then
             ' SlotHolder130 runs only when the configured character matches. The same pattern
             ' repeats in the other key handlers.
@@ -126,7 +126,7 @@ Partial Public Class frmReceivedDetail
 
 #Region "Quantity and Rate Events"
 
-    Private Sub OnValidateAndRefresh(sender As Object, e As EventArgs)
+    Private Sub OnValidateAndRefresh(sender As Object, e As EventArgs) Handles txtDiscountPercent.Validated
         ' Both conditions are evaluated (Or). If either matches, the quantity text is replaced
         ' before the totals run, so CalculateReceivedTotals never sees the rejected value.
         If SlotHolder106.Execute(Holder045.Invoke(txtQty), "", ResourceReader.ReadInt32(120188) <> 0) = ResourceReader.ReadInt32(120192) Or EmptyStringCheck.Execute(Holder045.Invoke(txtQty)) = ResourceReader.ReadInt32(120196) Then SlotHolder075.Invoke(txtQty, StringTable2.GetString(12928))
@@ -134,12 +134,12 @@ Partial Public Class frmReceivedDetail
         CalculateReceivedTotals()
     End Sub
 
-    Private Sub OnValidateAndRefreshItem(sender As Object, e As EventArgs)
+    Private Sub OnValidateAndRefreshItem(sender As Object, e As EventArgs) Handles txtSpecialDiscount.Validated
         If SlotHolder106.Execute(Holder045.Invoke(txtReceivedRate), "", ResourceReader.ReadInt32(120200) <> 0) = ResourceReader.ReadInt32(120204) Or EmptyStringCheck.Execute(Holder045.Invoke(txtReceivedRate)) = ResourceReader.ReadInt32(120208) Then SlotHolder075.Invoke(txtReceivedRate, StringTable2.GetString(12928))
         CalculateReceivedTotals()
     End Sub
 
-    Private Sub OnUpdateRowState(sender As Object, e As EventArgs)
+    Private Sub OnUpdateRowState(sender As Object, e As EventArgs) Handles dgvData.SelectionChanged
         If BatchHolder2.Invoke(chkShowDetail) Then
             ' Each branch sets both columns from its own configured values. Totals are recomputed
             ' afterwards whichever branch ran.
@@ -156,7 +156,7 @@ Partial Public Class frmReceivedDetail
 
 #Region "Item Search Events"
 
-    Private Sub OnAutoCompleteSetup(sender As Object, e As EventArgs)
+    Private Sub OnAutoCompleteSetup(sender As Object, e As EventArgs) Handles chkItemNameSearch.CheckedChanged
         ' Holder114 runs before the mode, source and list are set, in both branches.
         Holder114.Invoke(txtSearch)
         ' The two branches differ only in the mode and source values. Each one fills a collection

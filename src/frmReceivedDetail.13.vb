@@ -8,7 +8,7 @@ Partial Public Class frmReceivedDetail
     ''' A dot is taken as "next field" instead of being typed, so these fields never hold a decimal
     ''' point.
     ''' </summary>
-    Private Sub RestrictKeyPressToDigits(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub RestrictKeyPressToDigits(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCusPostCode.KeyPress
         If Asc(e.KeyChar) = 46 Then
             e.Handled = True
             SendKeys.Send("{TAB}")
@@ -19,7 +19,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub HandleReceivedKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleReceivedKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtReceivedEntry.KeyDown
         ' Sending Tab moves focus to the next control in tab order.
         If e.KeyCode = Keys.Enter Then
             e.Handled = True
@@ -36,7 +36,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub SaveCoverPage(sender As Object, e As System.EventArgs)
+    Private Sub SaveCoverPage(sender As Object, e As System.EventArgs) Handles btnPreview.Click
         Dim arcover As arCoverPage
         Dim ex As System.Exception
 
@@ -102,7 +102,7 @@ Partial Public Class frmReceivedDetail
         Viewer2.Document = arcover.Document
     End Sub
 
-    Private Sub ShowCoverPreview(sender As Object, e As System.EventArgs)
+    Private Sub ShowCoverPreview(sender As Object, e As System.EventArgs) Handles btnPaperForm.Click
         CoverPageType = ePreviewDoc.Invoice
 
         Dim arcover As arCoverPage = GetCoverPage()
@@ -111,7 +111,7 @@ Partial Public Class frmReceivedDetail
         Viewer2.Document = arcover.Document
     End Sub
 
-    Private Sub OnPageTypeChanged(sender As Object, e As System.EventArgs)
+    Private Sub OnPageTypeChanged(sender As Object, e As System.EventArgs) Handles cboCoverLayout.SelectedIndexChanged
 
         Dim cmbctx As ComboBox = CType(sender, ComboBox)
         ' Any other index, such as -1 after the selection is cleared, leaves the current document
@@ -189,7 +189,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub UpdateEnabledState(sender As Object, e As System.EventArgs)
+    Private Sub UpdateEnabledState(sender As Object, e As System.EventArgs) Handles chkCoverPage.CheckedChanged
         ' Disabling the panel also disables every control inside it.
         If chkCoverPage.Checked Then
             Panel3.Enabled = True

@@ -6,7 +6,7 @@ Partial Public Class frmReceivedDetail
     Inherits Form
 
 
-    Private Sub OnEnterKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnEnterKeyDown(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Keeps the key from also reaching the focused control, so it acts only as a move.
             e.SuppressKeyPress = True
@@ -14,7 +14,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub OnDownKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnDownKeyDown(sender As Object, e As KeyEventArgs) Handles txtRec.KeyDown
         If e.KeyCode = Keys.Down Then
             e.SuppressKeyPress = True
             CurrencyTextBoxX7.Focus()
@@ -43,34 +43,34 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub ValidateAndFlagItemA(sender As Object, e As EventArgs)
+    Private Sub ValidateAndFlagItemA(sender As Object, e As EventArgs) Handles CurrencyTextBoxX24.Validated
         ' A blank box becomes "0.00" because CDbl throws on an empty string. For example, "12.5"
         ' shows as "12.50".
         If CurrencyTextBoxX24.Text = "" Or CurrencyTextBoxX24.Text.Length = 0 Then CurrencyTextBoxX24.Text = "0.00"
         CurrencyTextBoxX24.Text = Format(CDbl(CurrencyTextBoxX24.Text), "0.00")
     End Sub
 
-    Private Sub ValidateAndFlagItemB(sender As Object, e As EventArgs)
+    Private Sub ValidateAndFlagItemB(sender As Object, e As EventArgs) Handles CurrencyTextBoxX26.Validated
         If CurrencyTextBoxX26.Text = "" Or CurrencyTextBoxX26.Text.Length = 0 Then CurrencyTextBoxX26.Text = "0.00"
         CurrencyTextBoxX26.Text = Format(CDbl(CurrencyTextBoxX26.Text), "0.00")
     End Sub
 
-    Private Sub ValidateAndFlagItemC(sender As Object, e As EventArgs)
+    Private Sub ValidateAndFlagItemC(sender As Object, e As EventArgs) Handles CurrencyTextBoxX28.Validated
         If CurrencyTextBoxX28.Text = "" Or CurrencyTextBoxX28.Text.Length = 0 Then CurrencyTextBoxX28.Text = "0.00"
         CurrencyTextBoxX28.Text = Format(CDbl(CurrencyTextBoxX28.Text), "0.00")
     End Sub
 
-    Private Sub ValidateAndFlagItemD(sender As Object, e As EventArgs)
+    Private Sub ValidateAndFlagItemD(sender As Object, e As EventArgs) Handles CurrencyTextBoxX30.Validated
         If CurrencyTextBoxX30.Text = "" Or CurrencyTextBoxX30.Text.Length = 0 Then CurrencyTextBoxX30.Text = "0.00"
         CurrencyTextBoxX30.Text = Format(CDbl(CurrencyTextBoxX30.Text), "0.00")
     End Sub
 
-    Private Sub ValidateAndFlagItemE(sender As Object, e As EventArgs)
+    Private Sub ValidateAndFlagItemE(sender As Object, e As EventArgs) Handles CurrencyTextBoxX32.Validated
         If CurrencyTextBoxX32.Text = "" Or CurrencyTextBoxX32.Text.Length = 0 Then CurrencyTextBoxX32.Text = "0.00"
         CurrencyTextBoxX32.Text = Format(CDbl(CurrencyTextBoxX32.Text), "0.00")
     End Sub
 
-    Private Sub MoveSelectedRowUp(sender As Object, e As EventArgs)
+    Private Sub MoveSelectedRowUp(sender As Object, e As EventArgs) Handles btnMoveUp.Click
         If dgvData.RowCount = 0 Then Exit Sub
         Try
             With dgvData
@@ -94,7 +94,7 @@ Partial Public Class frmReceivedDetail
         End Try
     End Sub
 
-    Private Sub MoveSelectedRowDown(sender As Object, e As EventArgs)
+    Private Sub MoveSelectedRowDown(sender As Object, e As EventArgs) Handles btnMoveDown.Click
         If dgvData.RowCount = 0 Then Exit Sub
         Try
             With dgvData
@@ -115,7 +115,7 @@ Partial Public Class frmReceivedDetail
         End Try
     End Sub
 
-    Private Sub OnTabSelectionChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs)
+    Private Sub OnTabSelectionChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs) Handles tabReceived.SelectedTabChanged
         ' Indexes other than 0 to 2 leave visibility as it was.
         Select Case tabReceived.SelectedTabIndex
             Case 0
@@ -127,7 +127,7 @@ Partial Public Class frmReceivedDetail
         End Select
     End Sub
 
-    Private Sub ShowSupplierDialog(sender As Object, e As EventArgs)
+    Private Sub ShowSupplierDialog(sender As Object, e As EventArgs) Handles btnSearchSupplier.Click
         ' Cleared first so that only a value set while the supplier dialog is open counts as a
         ' pick.
         DatabaseModule.UserName = ""

@@ -22,7 +22,7 @@ Partial Class frmReceivedDetail
     ''' <summary>
     ''' Keys whose offset matches no case are ignored.
     ''' </summary>
-    Private Sub HandleShortcutKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleShortcutKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Each case is an offset from a base key code read at run time, so changing that value
         ' shifts every shortcut together. Codes below the base give negative offsets and match no
         ' case.

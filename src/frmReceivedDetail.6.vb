@@ -78,7 +78,7 @@ Partial Public Class frmReceivedDetail
         End Select
     End Sub
 
-    Private Sub OnProductSearchClick(sender As Object, e As EventArgs)
+    Private Sub OnProductSearchClick(sender As Object, e As EventArgs) Handles btnSearchProduct.Click
         ' UserName carries the picked product back from frmProduct. It is cleared before and after
         ' the dialog so a stale pick is never loaded.
         Support.DatabaseModule.UserName = ""
@@ -95,12 +95,12 @@ Partial Public Class frmReceivedDetail
         Dim blnFocused As Boolean = Me.txtSearch.Focus()
     End Sub
 
-    Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Support.SlotHolder062.Invoke(Me)
         Support.XericHolder.Invoke(Me)
     End Sub
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 
 End Class

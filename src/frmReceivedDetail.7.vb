@@ -1,7 +1,7 @@
 Partial Public Class frmReceivedDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnFormKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles grvItem.KeyDown
         Dim productName As String
         Dim productId As Object = grvItem.GetFocusedRowCellValue(grvItemSecColProId)
         ' An open product window is switched to view mode on every key, not just Delete.
@@ -50,7 +50,7 @@ Partial Public Class frmReceivedDetail
     Private Sub OnButtonClick(sender As Object, e As System.EventArgs)
         Support.StringDateHelpers.ClearInputLanguages()
     End Sub
-    Private Sub OnFormKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnFormKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles grvItem.KeyPress
         Dim keyPress As TextBox
         If grdItem.Visible = True Then
             ' Any keystroke puts an open product window into new mode.
@@ -61,8 +61,8 @@ Partial Public Class frmReceivedDetail
             ' Like treats the name box text as the pattern. Copying is skipped when it matches or
             ' when the batch or price editor has focus.
             If grvItem.Columns(grvItemSecColProName).ToString.TrimEnd Like grdItemTxtProName.Text Or _
-                grvItem.Columns(grvItemSecColBatchnumber).FocusedEditor = grvItem.Columns(grvItemSecColBatchnumber).ColumnEdit.Handler Or _
-                grvItem.Columns(grvItemSecColPrice).FocusedEditor = grvItem.Columns(grvItemSecColPrice).ColumnEdit.Handler Then
+                grvItem.Columns(grvItemSecColBatchnumber).FocusedEditor Is grvItem.Columns(grvItemSecColBatchnumber).ColumnEdit.Handler Or _
+                grvItem.Columns(grvItemSecColPrice).FocusedEditor Is grvItem.Columns(grvItemSecColPrice).ColumnEdit.Handler Then
             Else
                 grdItemTxtProName.Text = grvItem.GetFocusedRowCellDisplayText(grvItemSecColProName)
                 grdItemTxtPrice.Text = grvItem.GetFocusedRowCellDisplayText(grvItemSecColPrice)

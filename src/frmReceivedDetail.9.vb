@@ -44,7 +44,7 @@ Partial Public Class frmReceivedDetail
         ' Focus returns to the entry box whether or not anything was removed.
         Dim focused As Boolean = Holder043.Invoke(txtReceivedEntry)
     End Sub
-    Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkShowDetail.CheckedChanged
         If BoolConverter.Invoke(chkShowDetail) Then
             txtDetail.Text = SaveDescription()
             DepositHolder.Invoke(txtDetail, ResourceReader.ReadInt32(118208) <> 0)

@@ -458,6 +458,13 @@ Namespace DevExpress.XtraGrid.Columns
             _view = view
         End Sub
 
+        ''' <summary>The column itself when it belongs to this collection, else Nothing.</summary>
+        Default Public Overloads ReadOnly Property Item(ByVal column As GridColumn) As GridColumn
+            Get
+                Return If(Contains(column), column, Nothing)
+            End Get
+        End Property
+
         Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As GridColumn
             Get
                 Return ColumnByFieldName(fieldName)
