@@ -26,7 +26,7 @@ Partial Public Class arCoverPage
             txtPO_No.Text = Trim(.NotesTextBox.Text)
 
             sMemo = Trim(.NotesTextBox.Text)
-            sBuyer = Trim(.txtBuyer.Text)
+            sBuyer = Trim(._customerFullNameTextBox.Text)
             sNet = Trim(.PaymentTermsComboBox.Text)
             sDueDate = Trim(._dateDuePicker.Text)
             If .chkShowBuyerAndNet.Checked = True Then
