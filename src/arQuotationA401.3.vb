@@ -43,12 +43,12 @@ Partial Public Class arQuotationA401
                 txtReference.Text = ""
             End If
 
-            If RecordStore.Defaults.ShowLogo Then
+            If RecordStore.Product.ShowLogo Then
                 ' The logo path is the base folder joined to the configured file name; when that
                 ' file is missing, no image is loaded.
-                If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
+                If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                     ' Image.FromFile keeps the file locked while the image is held.
-                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
+                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                     picLogo.Visible = ResourceReader.ReadInt32(171628) <> 0
                 Else
                     picLogo.Visible = ResourceReader.ReadInt32(171632) <> 0
@@ -57,14 +57,14 @@ Partial Public Class arQuotationA401
                 picLogo.Visible = ResourceReader.ReadInt32(171636) <> 0
             End If
 
-            If RecordStore.Defaults.AfficherTampon Then
-                If If(StrComp(Trim(RecordStore.Defaults.TexteTampon), "", If(ResourceReader.ReadInt32(171640) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(171644), 1, 0) = ResourceReader.ReadInt32(171648) Then
-                    lblTampon.Text = StringTable2.GetString(303845) & RecordStore.Defaults.TexteTampon & StringTable2.GetString(24774)
+            If RecordStore.Product.ShowStamp Then
+                If If(StrComp(Trim(RecordStore.Product.StampText), "", If(ResourceReader.ReadInt32(171640) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(171644), 1, 0) = ResourceReader.ReadInt32(171648) Then
+                    lblTampon.Text = StringTable2.GetString(303845) & RecordStore.Product.StampText & StringTable2.GetString(24774)
                     lblTampon.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(171652))
                 End If
             End If
 
-            If RecordStore.Defaults.ShowDate Then
+            If RecordStore.Product.ShowDate Then
                 lblDate.Text = Format(.dtpDateQuotation.Value, StringTable2.GetString(22572))
                 lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(171656))
             End If

@@ -43,10 +43,10 @@ Partial Public Class arQuotationA403
             txtNote.Text = ""
         End If
 
-        If RecordStore.Defaults.ShowLogo Then
-            If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
+        If RecordStore.Product.ShowLogo Then
+            If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                 ' Image.FromFile keeps the logo file locked until the image is disposed.
-                picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
+                picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                 picLogo.Visible = ResourceReader.ReadInt32(178208) <> 0
             Else
                 picLogo.Visible = ResourceReader.ReadInt32(178212) <> 0
@@ -55,14 +55,14 @@ Partial Public Class arQuotationA403
             picLogo.Visible = ResourceReader.ReadInt32(178216) <> 0
         End If
 
-        If RecordStore.Defaults.ShowHeaderText Then
-            If If(String.Compare(Trim(RecordStore.Defaults.HeaderText), "", ResourceReader.ReadInt32(178220) <> 0) = ResourceReader.ReadInt32(178224), 1, 0) = ResourceReader.ReadInt32(178228) Then
-                lblHeaderText.Text = StringTable2.GetString(303845) & RecordStore.Defaults.HeaderText & StringTable2.GetString(24774)
+        If RecordStore.Product.PrintHeaderText Then
+            If If(String.Compare(Trim(RecordStore.Product.HeaderText1), "", ResourceReader.ReadInt32(178220) <> 0) = ResourceReader.ReadInt32(178224), 1, 0) = ResourceReader.ReadInt32(178228) Then
+                lblHeaderText.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText1 & StringTable2.GetString(24774)
                 lblHeaderText.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(178232))
             End If
         End If
 
-        If RecordStore.Defaults.ShowDate Then
+        If RecordStore.Product.ShowDate Then
             ' The date comes from the form's picker, not today's date.
             lblDate.Text = Format(objParent.dtpDateQuotation.Value, StringTable2.GetString(22572))
             lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(178236))

@@ -75,38 +75,6 @@ Namespace Global.Support
             ''' lists them by date.</summary>
             Public BranchID As Long
             Public Setting As String
-            ''' <summary>The company's details that the printed quotations show, and which of them
-            ''' they show.</summary>
-            Public CompanyName As String
-            Public CompanyShortName As String
-            Public TradeName As String
-            Public DistinctiveTitle As String
-            Public Activity As String
-            Public Address1 As String
-            Public Address2 As String
-            Public Address3 As String
-            Public Address4 As String
-            Public Street As String
-            Public StreetNumber As String
-            Public City As String
-            Public State As String
-            Public PostalCode As String
-            Public Country As String
-            Public Phone As String
-            Public Phone2 As String
-            Public Fax As String
-            Public Email As String
-            Public Website As String
-            Public TaxId As String
-            Public HeaderText As String
-            Public TexteTampon As String
-            Public ShowLogo As Boolean
-            Public ShowDate As Boolean
-            Public AfficherTampon As Boolean
-            Public ShowFullAddress As Boolean
-            Public ShowHeaderText As Boolean
-            Public IsAbroad As Boolean
-            Public UseLocalLabels As Boolean
             ''' <summary>Whether the receipts print the customer's previous balance.</summary>
             Public ShowPreviousDue As Boolean
         End Structure
@@ -235,9 +203,10 @@ Namespace Global.Support
             Public Mobile, CompanyNameEnglish, TradeName, Tagline, SignatureFile, LegalForm, LicenseNo, RegistrationNo, ContactLine As String
             Public UseLocalLabels, ShowSignature, ShowCaption, ShowPaymentDate, IsInternational As Boolean
             Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
-            ''' <summary>The footer note, slogan and validity date that the printed quotations show.</summary>
+            ''' <summary>The footer note, slogan, stamp text and validity date that the printed quotations show.</summary>
             Public FooterNote As String
             Public Slogan As String
+            Public StampText As String
             Public ShowSlogan As Boolean
             Public ShowValidityDate As Boolean
         End Structure
