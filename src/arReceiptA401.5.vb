@@ -66,22 +66,22 @@ Partial Public Class arReceiptA401
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325644))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
             End Select
         End If

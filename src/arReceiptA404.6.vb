@@ -70,25 +70,25 @@ Partial Public Class arReceiptA404
                     TextSetter.Invoke(txtTitle, StringTable2.GetString(61924))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
                 Case 2
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
                 Case 3
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326249))
                 Case 4
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
                 Case 5
                     TextSetter.Invoke(txtTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
                 Case 6
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326249))
                 Case 7
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326249))
                 Case 8
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326249))
             End Select
         End If

@@ -121,6 +121,7 @@ Partial Public Class arReceiptA404
     Friend WithEvents txtCompanyName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtContact As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtContent As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCopyNote As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCurrentDue As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCustomerAddress As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtCustomerCode As DataDynamics.ActiveReports.TextBox
@@ -151,9 +152,11 @@ Partial Public Class arReceiptA404
     Friend WithEvents txtReceiptTitle As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReceiptTitle2 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtSVC_DETAIL_DESC_ARD As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSubtitle As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTO As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTax As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTaxCode As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTitle As DataDynamics.ActiveReports.TextBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -205,6 +208,7 @@ Partial Public Class arReceiptA404
         Me.txtCompanyName = New DataDynamics.ActiveReports.TextBox()
         Me.txtContact = New DataDynamics.ActiveReports.TextBox()
         Me.txtContent = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCopyNote = New DataDynamics.ActiveReports.TextBox()
         Me.txtCustomerAddress = New DataDynamics.ActiveReports.TextBox()
         Me.txtCustomerCode = New DataDynamics.ActiveReports.TextBox()
         Me.txtCustomerName = New DataDynamics.ActiveReports.TextBox()
@@ -213,7 +217,9 @@ Partial Public Class arReceiptA404
         Me.txtIssueDate = New DataDynamics.ActiveReports.TextBox()
         Me.txtPhone = New DataDynamics.ActiveReports.TextBox()
         Me.txtReceiptNumber = New DataDynamics.ActiveReports.TextBox()
+        Me.txtSubtitle = New DataDynamics.ActiveReports.TextBox()
         Me.txtTaxCode = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTitle = New DataDynamics.ActiveReports.TextBox()
         Me.txtUnit = New DataDynamics.ActiveReports.TextBox()
         Me.txtPrice = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmount = New DataDynamics.ActiveReports.TextBox()
@@ -255,8 +261,8 @@ Partial Public Class arReceiptA404
         '
         'PageHeader1
         '
-        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAddress, Me.CompanyLabel, Me.Field1, Me.Field10, Me.Field11, Me.Field12, Me.Field13, Me.Field14, Me.Field15, Me.Field16, Me.Field17, Me.Field18, Me.Field19, Me.Field2, Me.Field20, Me.Field21, Me.Field22, Me.Field23, Me.Field24, Me.Field25, Me.Field26, Me.Field27, Me.Field28, Me.Field29, Me.Field3, Me.Field30, Me.Field31, Me.Field32, Me.Field33, Me.Field34, Me.Field4, Me.Field5, Me.Field6, Me.Field7, Me.Field8, Me.Field9, Me.TitleLabel, Me.bcReceiptNumber, Me.lblDueDate, Me.lblIssueDate, Me.lblNote, Me.txtCashier, Me.txtCompanyName, Me.txtContact, Me.txtContent, Me.txtCustomerAddress, Me.txtCustomerCode, Me.txtCustomerName, Me.txtDeliveryAddress, Me.txtDueDate, Me.txtIssueDate, Me.txtPhone, Me.txtReceiptNumber, Me.txtTaxCode})
-        Me.PageHeader1.Height = 4.01!
+        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAddress, Me.CompanyLabel, Me.Field1, Me.Field10, Me.Field11, Me.Field12, Me.Field13, Me.Field14, Me.Field15, Me.Field16, Me.Field17, Me.Field18, Me.Field19, Me.Field2, Me.Field20, Me.Field21, Me.Field22, Me.Field23, Me.Field24, Me.Field25, Me.Field26, Me.Field27, Me.Field28, Me.Field29, Me.Field3, Me.Field30, Me.Field31, Me.Field32, Me.Field33, Me.Field34, Me.Field4, Me.Field5, Me.Field6, Me.Field7, Me.Field8, Me.Field9, Me.TitleLabel, Me.bcReceiptNumber, Me.lblDueDate, Me.lblIssueDate, Me.lblNote, Me.txtCashier, Me.txtCompanyName, Me.txtContact, Me.txtContent, Me.txtCopyNote, Me.txtCustomerAddress, Me.txtCustomerCode, Me.txtCustomerName, Me.txtDeliveryAddress, Me.txtDueDate, Me.txtIssueDate, Me.txtPhone, Me.txtReceiptNumber, Me.txtSubtitle, Me.txtTaxCode, Me.txtTitle})
+        Me.PageHeader1.Height = 4.23!
         Me.PageHeader1.Name = "PageHeader1"
         Me.txtAddress.Name = "txtAddress"
         Me.txtAddress.Left = 0.00!
@@ -483,51 +489,66 @@ Partial Public Class arReceiptA404
         Me.txtContent.Top = 3.08!
         Me.txtContent.Width = 2.40!
         Me.txtContent.Height = 0.2!
+        Me.txtCopyNote.Name = "txtCopyNote"
+        Me.txtCopyNote.Left = 0.00!
+        Me.txtCopyNote.Top = 3.30!
+        Me.txtCopyNote.Width = 2.40!
+        Me.txtCopyNote.Height = 0.2!
         Me.txtCustomerAddress.Name = "txtCustomerAddress"
-        Me.txtCustomerAddress.Left = 0.00!
+        Me.txtCustomerAddress.Left = 2.50!
         Me.txtCustomerAddress.Top = 3.30!
         Me.txtCustomerAddress.Width = 2.40!
         Me.txtCustomerAddress.Height = 0.2!
         Me.txtCustomerCode.Name = "txtCustomerCode"
-        Me.txtCustomerCode.Left = 2.50!
+        Me.txtCustomerCode.Left = 5.00!
         Me.txtCustomerCode.Top = 3.30!
         Me.txtCustomerCode.Width = 2.40!
         Me.txtCustomerCode.Height = 0.2!
         Me.txtCustomerName.Name = "txtCustomerName"
-        Me.txtCustomerName.Left = 5.00!
-        Me.txtCustomerName.Top = 3.30!
+        Me.txtCustomerName.Left = 0.00!
+        Me.txtCustomerName.Top = 3.52!
         Me.txtCustomerName.Width = 2.40!
         Me.txtCustomerName.Height = 0.2!
         Me.txtDeliveryAddress.Name = "txtDeliveryAddress"
-        Me.txtDeliveryAddress.Left = 0.00!
+        Me.txtDeliveryAddress.Left = 2.50!
         Me.txtDeliveryAddress.Top = 3.52!
         Me.txtDeliveryAddress.Width = 2.40!
         Me.txtDeliveryAddress.Height = 0.2!
         Me.txtDueDate.Name = "txtDueDate"
-        Me.txtDueDate.Left = 2.50!
+        Me.txtDueDate.Left = 5.00!
         Me.txtDueDate.Top = 3.52!
         Me.txtDueDate.Width = 2.40!
         Me.txtDueDate.Height = 0.2!
         Me.txtIssueDate.Name = "txtIssueDate"
-        Me.txtIssueDate.Left = 5.00!
-        Me.txtIssueDate.Top = 3.52!
+        Me.txtIssueDate.Left = 0.00!
+        Me.txtIssueDate.Top = 3.74!
         Me.txtIssueDate.Width = 2.40!
         Me.txtIssueDate.Height = 0.2!
         Me.txtPhone.Name = "txtPhone"
-        Me.txtPhone.Left = 0.00!
+        Me.txtPhone.Left = 2.50!
         Me.txtPhone.Top = 3.74!
         Me.txtPhone.Width = 2.40!
         Me.txtPhone.Height = 0.2!
         Me.txtReceiptNumber.Name = "txtReceiptNumber"
-        Me.txtReceiptNumber.Left = 2.50!
+        Me.txtReceiptNumber.Left = 5.00!
         Me.txtReceiptNumber.Top = 3.74!
         Me.txtReceiptNumber.Width = 2.40!
         Me.txtReceiptNumber.Height = 0.2!
+        Me.txtSubtitle.Name = "txtSubtitle"
+        Me.txtSubtitle.Left = 0.00!
+        Me.txtSubtitle.Top = 3.96!
+        Me.txtSubtitle.Width = 2.40!
+        Me.txtSubtitle.Height = 0.2!
         Me.txtTaxCode.Name = "txtTaxCode"
-        Me.txtTaxCode.Left = 5.00!
-        Me.txtTaxCode.Top = 3.74!
+        Me.txtTaxCode.Left = 2.50!
+        Me.txtTaxCode.Top = 3.96!
         Me.txtTaxCode.Width = 2.40!
         Me.txtTaxCode.Height = 0.2!
+        Me.txtTitle.Name = "txtTitle"
+        Me.txtTitle.Left = 5.00!
+        Me.txtTitle.Top = 3.96!
+        Me.txtTitle.Width = 2.40!
+        Me.txtTitle.Height = 0.2!
         '
         'Detail1
         '

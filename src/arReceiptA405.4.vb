@@ -62,22 +62,22 @@ Partial Public Class arReceiptA405
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325644))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 3
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 4
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 5
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 6
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 7
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
             End Select
         End If

@@ -173,6 +173,8 @@ Partial Public Class arReceiptA405
     Friend WithEvents txtNotes As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtOrderReference As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPONumber As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReceiptSubtitle As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReceiptTitle As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReference As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReferenceNo As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtRemarks As DataDynamics.ActiveReports.TextBox
@@ -253,6 +255,8 @@ Partial Public Class arReceiptA405
         Me.txtInvoiceNo = New DataDynamics.ActiveReports.TextBox()
         Me.txtOrderReference = New DataDynamics.ActiveReports.TextBox()
         Me.txtPONumber = New DataDynamics.ActiveReports.TextBox()
+        Me.txtReceiptSubtitle = New DataDynamics.ActiveReports.TextBox()
+        Me.txtReceiptTitle = New DataDynamics.ActiveReports.TextBox()
         Me.txtReferenceNo = New DataDynamics.ActiveReports.TextBox()
         Me.txtRemarks = New DataDynamics.ActiveReports.TextBox()
         Me.txtSalesman = New DataDynamics.ActiveReports.TextBox()
@@ -513,7 +517,7 @@ Partial Public Class arReceiptA405
         '
         'PageFooterSection
         '
-        Me.PageFooterSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblAddressNote, Me.lblDueDate, Me.lblInvoiceDate, Me.picLogo, Me.txtAddressBlock, Me.txtCompanyContact, Me.txtCompanyName, Me.txtContact, Me.txtCustomerAddress, Me.txtCustomerName, Me.txtDeliveryName, Me.txtDueDate, Me.txtInvoiceDate, Me.txtInvoiceNo, Me.txtOrderReference, Me.txtPONumber, Me.txtReferenceNo, Me.txtRemarks, Me.txtSalesman, Me.txtShipTo, Me.txtTaxNumber, Me.txtTerms})
+        Me.PageFooterSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblAddressNote, Me.lblDueDate, Me.lblInvoiceDate, Me.picLogo, Me.txtAddressBlock, Me.txtCompanyContact, Me.txtCompanyName, Me.txtContact, Me.txtCustomerAddress, Me.txtCustomerName, Me.txtDeliveryName, Me.txtDueDate, Me.txtInvoiceDate, Me.txtInvoiceNo, Me.txtOrderReference, Me.txtPONumber, Me.txtReceiptSubtitle, Me.txtReceiptTitle, Me.txtReferenceNo, Me.txtRemarks, Me.txtSalesman, Me.txtShipTo, Me.txtTaxNumber, Me.txtTerms})
         Me.PageFooterSection.Height = 1.81!
         Me.PageFooterSection.Name = "PageFooterSection"
         Me.lblAddressNote.Name = "lblAddressNote"
@@ -596,33 +600,43 @@ Partial Public Class arReceiptA405
         Me.txtPONumber.Top = 1.10!
         Me.txtPONumber.Width = 2.40!
         Me.txtPONumber.Height = 0.2!
+        Me.txtReceiptSubtitle.Name = "txtReceiptSubtitle"
+        Me.txtReceiptSubtitle.Left = 2.50!
+        Me.txtReceiptSubtitle.Top = 1.10!
+        Me.txtReceiptSubtitle.Width = 2.40!
+        Me.txtReceiptSubtitle.Height = 0.2!
+        Me.txtReceiptTitle.Name = "txtReceiptTitle"
+        Me.txtReceiptTitle.Left = 5.00!
+        Me.txtReceiptTitle.Top = 1.10!
+        Me.txtReceiptTitle.Width = 2.40!
+        Me.txtReceiptTitle.Height = 0.2!
         Me.txtReferenceNo.Name = "txtReferenceNo"
-        Me.txtReferenceNo.Left = 2.50!
-        Me.txtReferenceNo.Top = 1.10!
+        Me.txtReferenceNo.Left = 0.00!
+        Me.txtReferenceNo.Top = 1.32!
         Me.txtReferenceNo.Width = 2.40!
         Me.txtReferenceNo.Height = 0.2!
         Me.txtRemarks.Name = "txtRemarks"
-        Me.txtRemarks.Left = 5.00!
-        Me.txtRemarks.Top = 1.10!
+        Me.txtRemarks.Left = 2.50!
+        Me.txtRemarks.Top = 1.32!
         Me.txtRemarks.Width = 2.40!
         Me.txtRemarks.Height = 0.2!
         Me.txtSalesman.Name = "txtSalesman"
-        Me.txtSalesman.Left = 0.00!
+        Me.txtSalesman.Left = 5.00!
         Me.txtSalesman.Top = 1.32!
         Me.txtSalesman.Width = 2.40!
         Me.txtSalesman.Height = 0.2!
         Me.txtShipTo.Name = "txtShipTo"
-        Me.txtShipTo.Left = 2.50!
-        Me.txtShipTo.Top = 1.32!
+        Me.txtShipTo.Left = 0.00!
+        Me.txtShipTo.Top = 1.54!
         Me.txtShipTo.Width = 2.40!
         Me.txtShipTo.Height = 0.2!
         Me.txtTaxNumber.Name = "txtTaxNumber"
-        Me.txtTaxNumber.Left = 5.00!
-        Me.txtTaxNumber.Top = 1.32!
+        Me.txtTaxNumber.Left = 2.50!
+        Me.txtTaxNumber.Top = 1.54!
         Me.txtTaxNumber.Width = 2.40!
         Me.txtTaxNumber.Height = 0.2!
         Me.txtTerms.Name = "txtTerms"
-        Me.txtTerms.Left = 0.00!
+        Me.txtTerms.Left = 5.00!
         Me.txtTerms.Top = 1.54!
         Me.txtTerms.Width = 2.40!
         Me.txtTerms.Height = 0.2!

@@ -67,25 +67,25 @@ Partial Public Class arReceiptA406
                     Me.txtVATInv1.Text = StringTable2.GetString(61924)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 2
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 3
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 4
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 5
                     Me.txtVATInv1.Text = StringTable2.GetString(325741)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 6
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 7
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 8
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
             End Select
         End If

@@ -75,6 +75,9 @@ Partial Public Class arReceiptA406
     Friend WithEvents txtVATAmount As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtVATDemo1 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtVATDemo2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtVATInv1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtVATInv2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtVATInv3 As DataDynamics.ActiveReports.TextBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -133,6 +136,9 @@ Partial Public Class arReceiptA406
         Me.txtVATAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtVATDemo1 = New DataDynamics.ActiveReports.TextBox()
         Me.txtVATDemo2 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtVATInv1 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtVATInv2 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtVATInv3 = New DataDynamics.ActiveReports.TextBox()
         Me.txtUnit = New DataDynamics.ActiveReports.TextBox()
         Me.txtAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtDescription = New DataDynamics.ActiveReports.TextBox()
@@ -162,8 +168,8 @@ Partial Public Class arReceiptA406
         '
         'ReportPageHeader
         '
-        Me.ReportPageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAddress, Me.txtRemark, Me.txtNetTotal, Me.Textbox10, Me.Textbox11, Me.Textbox220, Me.Textbox221, Me.Textbox222, Me.Textbox223, Me.Textbox224, Me.Textbox225, Me.Textbox226, Me.Textbox227, Me.Textbox228, Me.barInvoiceNo, Me.lblDeliveryDate, Me.lblDueDate, Me.txtAddress1, Me.txtAddress11, Me.txtAddress2, Me.txtAddress21, Me.txtAddress3, Me.txtAddress31, Me.txtAddressADMIN1, Me.txtAddressADMIN11, Me.txtAddressADMIN2, Me.txtAddressADMIN21, Me.txtAddressADMIN3, Me.txtAddressADMIN31, Me.txtAddressADMIN4, Me.txtAddressADMIN41, Me.txtAddressADMIN5, Me.txtAddressADMIN51, Me.txtAddressADMIN6, Me.txtAddressADMIN61, Me.txtBuyerAccount, Me.txtBuyerTaxCode, Me.txtCompanyTaxCode, Me.txtCustomerAddress, Me.txtCustomerCode, Me.txtCustomerName, Me.txtCustomerName1, Me.txtDeliveryDate, Me.txtDepositValue, Me.txtDueDate, Me.txtInvoiceNo, Me.txtPaymentMethod, Me.txtPhone, Me.txtTotal, Me.txtVATAmount, Me.txtVATDemo1, Me.txtVATDemo2})
-        Me.ReportPageHeader.Height = 4.01!
+        Me.ReportPageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAddress, Me.txtRemark, Me.txtNetTotal, Me.Textbox10, Me.Textbox11, Me.Textbox220, Me.Textbox221, Me.Textbox222, Me.Textbox223, Me.Textbox224, Me.Textbox225, Me.Textbox226, Me.Textbox227, Me.Textbox228, Me.barInvoiceNo, Me.lblDeliveryDate, Me.lblDueDate, Me.txtAddress1, Me.txtAddress11, Me.txtAddress2, Me.txtAddress21, Me.txtAddress3, Me.txtAddress31, Me.txtAddressADMIN1, Me.txtAddressADMIN11, Me.txtAddressADMIN2, Me.txtAddressADMIN21, Me.txtAddressADMIN3, Me.txtAddressADMIN31, Me.txtAddressADMIN4, Me.txtAddressADMIN41, Me.txtAddressADMIN5, Me.txtAddressADMIN51, Me.txtAddressADMIN6, Me.txtAddressADMIN61, Me.txtBuyerAccount, Me.txtBuyerTaxCode, Me.txtCompanyTaxCode, Me.txtCustomerAddress, Me.txtCustomerCode, Me.txtCustomerName, Me.txtCustomerName1, Me.txtDeliveryDate, Me.txtDepositValue, Me.txtDueDate, Me.txtInvoiceNo, Me.txtPaymentMethod, Me.txtPhone, Me.txtTotal, Me.txtVATAmount, Me.txtVATDemo1, Me.txtVATDemo2, Me.txtVATInv1, Me.txtVATInv2, Me.txtVATInv3})
+        Me.ReportPageHeader.Height = 4.23!
         Me.ReportPageHeader.Name = "ReportPageHeader"
         Me.txtAddress.Name = "txtAddress"
         Me.txtAddress.Left = 0.00!
@@ -425,6 +431,21 @@ Partial Public Class arReceiptA406
         Me.txtVATDemo2.Top = 3.74!
         Me.txtVATDemo2.Width = 2.40!
         Me.txtVATDemo2.Height = 0.2!
+        Me.txtVATInv1.Name = "txtVATInv1"
+        Me.txtVATInv1.Left = 2.50!
+        Me.txtVATInv1.Top = 3.74!
+        Me.txtVATInv1.Width = 2.40!
+        Me.txtVATInv1.Height = 0.2!
+        Me.txtVATInv2.Name = "txtVATInv2"
+        Me.txtVATInv2.Left = 5.00!
+        Me.txtVATInv2.Top = 3.74!
+        Me.txtVATInv2.Width = 2.40!
+        Me.txtVATInv2.Height = 0.2!
+        Me.txtVATInv3.Name = "txtVATInv3"
+        Me.txtVATInv3.Left = 0.00!
+        Me.txtVATInv3.Top = 3.96!
+        Me.txtVATInv3.Width = 2.40!
+        Me.txtVATInv3.Height = 0.2!
         '
         'ReportDetail
         '

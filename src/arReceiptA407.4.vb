@@ -148,9 +148,9 @@ Partial Public Class arReceiptA407
 
         Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex
             Case ResourceReader.ReadInt32(208328)
-                lblNumeroDocumento.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtNumeroDocumento.Text & StringTable2.GetString(10647)
+                lblNumeroDocumento.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
             Case Else
-                lblNumeroDocumento.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtNumeroDocumento.Text & StringTable2.GetString(10647)
+                lblNumeroDocumento.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End Select
 
         txtDireccionMatriz.Text = "" & Trim(RecordStore.Product.Address)

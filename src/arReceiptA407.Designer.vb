@@ -149,6 +149,7 @@ Partial Public Class arReceiptA407
     Friend WithEvents lblFechaVencimiento As DataDynamics.ActiveReports.Label
     Friend WithEvents lblLeyenda As DataDynamics.ActiveReports.Label
     Friend WithEvents lblNumeroCuenta As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblNumeroDocumento As DataDynamics.ActiveReports.Label
     Friend WithEvents lblPorcentaje As DataDynamics.ActiveReports.Label
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents txtBanco As DataDynamics.ActiveReports.TextBox
@@ -222,6 +223,7 @@ Partial Public Class arReceiptA407
         Me.lblFechaVencimiento = New DataDynamics.ActiveReports.Label()
         Me.lblLeyenda = New DataDynamics.ActiveReports.Label()
         Me.lblNumeroCuenta = New DataDynamics.ActiveReports.Label()
+        Me.lblNumeroDocumento = New DataDynamics.ActiveReports.Label()
         Me.lblPorcentaje = New DataDynamics.ActiveReports.Label()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
         Me.txtBanco = New DataDynamics.ActiveReports.TextBox()
@@ -248,8 +250,8 @@ Partial Public Class arReceiptA407
         '
         'PageHeader1
         '
-        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Label1, Me.Label3, Me.Label4, Me.Label5, Me.Label6, Me.Label7, Me.Label8, Me.Label9, Me.Label10, Me.Label11, Me.Label12, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label17, Me.Label19, Me.Label21, Me.Label22, Me.Label23, Me.Label24, Me.Label25, Me.Label26, Me.Label27, Me.Label29, Me.Label30, Me.Label31, Me.Label32, Me.Label34, Me.Label18, Me.Label2, Me.Label20, Me.Label28, Me.Label33, Me.TextBox1, Me.chkFormaPago1, Me.chkFormaPago2, Me.chkFormaPago3, Me.chkFormaPago4, Me.lblBanco, Me.lblEmpresa, Me.lblFechaVencimiento, Me.lblLeyenda, Me.lblNumeroCuenta, Me.lblPorcentaje, Me.picLogo, Me.txtBanco, Me.txtConcepto, Me.txtDescuento, Me.txtDireccionMatriz, Me.txtDireccionSucursal, Me.txtNeto, Me.txtNumeroCuenta, Me.txtNumeroRecibo, Me.txtObservacion, Me.txtOtrosDescuentos, Me.txtRetencion, Me.txtSubtotal, Me.txtTotal, Me.txtTotalLetras})
-        Me.PageHeader1.Height = 4.45!
+        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Label1, Me.Label3, Me.Label4, Me.Label5, Me.Label6, Me.Label7, Me.Label8, Me.Label9, Me.Label10, Me.Label11, Me.Label12, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label17, Me.Label19, Me.Label21, Me.Label22, Me.Label23, Me.Label24, Me.Label25, Me.Label26, Me.Label27, Me.Label29, Me.Label30, Me.Label31, Me.Label32, Me.Label34, Me.Label18, Me.Label2, Me.Label20, Me.Label28, Me.Label33, Me.TextBox1, Me.chkFormaPago1, Me.chkFormaPago2, Me.chkFormaPago3, Me.chkFormaPago4, Me.lblBanco, Me.lblEmpresa, Me.lblFechaVencimiento, Me.lblLeyenda, Me.lblNumeroCuenta, Me.lblNumeroDocumento, Me.lblPorcentaje, Me.picLogo, Me.txtBanco, Me.txtConcepto, Me.txtDescuento, Me.txtDireccionMatriz, Me.txtDireccionSucursal, Me.txtNeto, Me.txtNumeroCuenta, Me.txtNumeroRecibo, Me.txtObservacion, Me.txtOtrosDescuentos, Me.txtRetencion, Me.txtSubtotal, Me.txtTotal, Me.txtTotalLetras})
+        Me.PageHeader1.Height = 4.67!
         Me.PageHeader1.Name = "PageHeader1"
         Me.Label1.Name = "Label1"
         Me.Label1.Left = 0.00!
@@ -471,84 +473,89 @@ Partial Public Class arReceiptA407
         Me.lblNumeroCuenta.Top = 3.08!
         Me.lblNumeroCuenta.Width = 2.40!
         Me.lblNumeroCuenta.Height = 0.2!
+        Me.lblNumeroDocumento.Name = "lblNumeroDocumento"
+        Me.lblNumeroDocumento.Left = 5.00!
+        Me.lblNumeroDocumento.Top = 3.08!
+        Me.lblNumeroDocumento.Width = 2.40!
+        Me.lblNumeroDocumento.Height = 0.2!
         Me.lblPorcentaje.Name = "lblPorcentaje"
-        Me.lblPorcentaje.Left = 5.00!
-        Me.lblPorcentaje.Top = 3.08!
+        Me.lblPorcentaje.Left = 0.00!
+        Me.lblPorcentaje.Top = 3.30!
         Me.lblPorcentaje.Width = 2.40!
         Me.lblPorcentaje.Height = 0.2!
         Me.picLogo.Name = "picLogo"
-        Me.picLogo.Left = 0.00!
+        Me.picLogo.Left = 2.50!
         Me.picLogo.Top = 3.30!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.txtBanco.Name = "txtBanco"
-        Me.txtBanco.Left = 2.50!
+        Me.txtBanco.Left = 5.00!
         Me.txtBanco.Top = 3.30!
         Me.txtBanco.Width = 2.40!
         Me.txtBanco.Height = 0.2!
         Me.txtConcepto.Name = "txtConcepto"
-        Me.txtConcepto.Left = 5.00!
-        Me.txtConcepto.Top = 3.30!
+        Me.txtConcepto.Left = 0.00!
+        Me.txtConcepto.Top = 3.52!
         Me.txtConcepto.Width = 2.40!
         Me.txtConcepto.Height = 0.2!
         Me.txtDescuento.Name = "txtDescuento"
-        Me.txtDescuento.Left = 0.00!
+        Me.txtDescuento.Left = 2.50!
         Me.txtDescuento.Top = 3.52!
         Me.txtDescuento.Width = 2.40!
         Me.txtDescuento.Height = 0.2!
         Me.txtDireccionMatriz.Name = "txtDireccionMatriz"
-        Me.txtDireccionMatriz.Left = 2.50!
+        Me.txtDireccionMatriz.Left = 5.00!
         Me.txtDireccionMatriz.Top = 3.52!
         Me.txtDireccionMatriz.Width = 2.40!
         Me.txtDireccionMatriz.Height = 0.2!
         Me.txtDireccionSucursal.Name = "txtDireccionSucursal"
-        Me.txtDireccionSucursal.Left = 5.00!
-        Me.txtDireccionSucursal.Top = 3.52!
+        Me.txtDireccionSucursal.Left = 0.00!
+        Me.txtDireccionSucursal.Top = 3.74!
         Me.txtDireccionSucursal.Width = 2.40!
         Me.txtDireccionSucursal.Height = 0.2!
         Me.txtNeto.Name = "txtNeto"
-        Me.txtNeto.Left = 0.00!
+        Me.txtNeto.Left = 2.50!
         Me.txtNeto.Top = 3.74!
         Me.txtNeto.Width = 2.40!
         Me.txtNeto.Height = 0.2!
         Me.txtNumeroCuenta.Name = "txtNumeroCuenta"
-        Me.txtNumeroCuenta.Left = 2.50!
+        Me.txtNumeroCuenta.Left = 5.00!
         Me.txtNumeroCuenta.Top = 3.74!
         Me.txtNumeroCuenta.Width = 2.40!
         Me.txtNumeroCuenta.Height = 0.2!
         Me.txtNumeroRecibo.Name = "txtNumeroRecibo"
-        Me.txtNumeroRecibo.Left = 5.00!
-        Me.txtNumeroRecibo.Top = 3.74!
+        Me.txtNumeroRecibo.Left = 0.00!
+        Me.txtNumeroRecibo.Top = 3.96!
         Me.txtNumeroRecibo.Width = 2.40!
         Me.txtNumeroRecibo.Height = 0.2!
         Me.txtObservacion.Name = "txtObservacion"
-        Me.txtObservacion.Left = 0.00!
+        Me.txtObservacion.Left = 2.50!
         Me.txtObservacion.Top = 3.96!
         Me.txtObservacion.Width = 2.40!
         Me.txtObservacion.Height = 0.2!
         Me.txtOtrosDescuentos.Name = "txtOtrosDescuentos"
-        Me.txtOtrosDescuentos.Left = 2.50!
+        Me.txtOtrosDescuentos.Left = 5.00!
         Me.txtOtrosDescuentos.Top = 3.96!
         Me.txtOtrosDescuentos.Width = 2.40!
         Me.txtOtrosDescuentos.Height = 0.2!
         Me.txtRetencion.Name = "txtRetencion"
-        Me.txtRetencion.Left = 5.00!
-        Me.txtRetencion.Top = 3.96!
+        Me.txtRetencion.Left = 0.00!
+        Me.txtRetencion.Top = 4.18!
         Me.txtRetencion.Width = 2.40!
         Me.txtRetencion.Height = 0.2!
         Me.txtSubtotal.Name = "txtSubtotal"
-        Me.txtSubtotal.Left = 0.00!
+        Me.txtSubtotal.Left = 2.50!
         Me.txtSubtotal.Top = 4.18!
         Me.txtSubtotal.Width = 2.40!
         Me.txtSubtotal.Height = 0.2!
         Me.txtTotal.Name = "txtTotal"
-        Me.txtTotal.Left = 2.50!
+        Me.txtTotal.Left = 5.00!
         Me.txtTotal.Top = 4.18!
         Me.txtTotal.Width = 2.40!
         Me.txtTotal.Height = 0.2!
         Me.txtTotalLetras.Name = "txtTotalLetras"
-        Me.txtTotalLetras.Left = 5.00!
-        Me.txtTotalLetras.Top = 4.18!
+        Me.txtTotalLetras.Left = 0.00!
+        Me.txtTotalLetras.Top = 4.40!
         Me.txtTotalLetras.Width = 2.40!
         Me.txtTotalLetras.Height = 0.2!
         '

@@ -58,19 +58,19 @@ Partial Public Class arReceiptA408
                 Case 1
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61924))
                 Case 2
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
             End Select
         End If
 

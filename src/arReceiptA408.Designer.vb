@@ -118,7 +118,7 @@ Partial Public Class arReceiptA408
 	Private _runningTotal As Double
 	Private _pageCount As Integer
 	Private _lookupKey As Integer
-	Private _sessionId As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.GetCurrent().GetSessionId())
+	Private _sessionId As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.Current.GetSessionId())
 
     Friend WithEvents FieldBox01 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents FieldBox02 As DataDynamics.ActiveReports.TextBox
@@ -157,6 +157,8 @@ Partial Public Class arReceiptA408
     Friend WithEvents lblReceiptNo As DataDynamics.ActiveReports.Label
     Friend WithEvents lblReceivedFrom As DataDynamics.ActiveReports.Label
     Friend WithEvents lblReference As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblSubTitle As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblTitle As DataDynamics.ActiveReports.Label
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents txtAdvance As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
@@ -230,6 +232,8 @@ Partial Public Class arReceiptA408
         Me.lblDeliveryDate = New DataDynamics.ActiveReports.Label()
         Me.lblDueDate = New DataDynamics.ActiveReports.Label()
         Me.lblReference = New DataDynamics.ActiveReports.Label()
+        Me.lblSubTitle = New DataDynamics.ActiveReports.Label()
+        Me.lblTitle = New DataDynamics.ActiveReports.Label()
         Me.txtClientAddress = New DataDynamics.ActiveReports.TextBox()
         Me.txtClientCity = New DataDynamics.ActiveReports.TextBox()
         Me.txtClientName = New DataDynamics.ActiveReports.TextBox()
@@ -273,7 +277,7 @@ Partial Public Class arReceiptA408
         '
         'PageHeader1
         '
-        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.CustomerNameBox, Me.ItemQuantityBox, Me.ItemTotalBox, Me.FooterNoteLabel, Me.txtAddress, Me.FieldBox01, Me.FieldBox02, Me.FieldBox03, Me.FieldBox04, Me.FieldBox05, Me.FieldBox06, Me.FieldBox07, Me.FieldBox08, Me.FieldBox09, Me.FieldBox10, Me.FieldBox11, Me.FieldBox12, Me.FieldBox13, Me.FieldBox14, Me.FieldBox15, Me.FieldBox16, Me.FieldBox17, Me.FieldBox18, Me.FieldBox19, Me.FieldBox20, Me.FieldBox21, Me.FieldBox22, Me.FieldBox23, Me.FieldBox24, Me.FieldBox25, Me.FieldBox26, Me.FieldBox27, Me.lblClientName, Me.lblDeliveryDate, Me.lblDueDate, Me.lblReference, Me.txtClientAddress, Me.txtClientCity, Me.txtClientName, Me.txtClientPhone, Me.txtClientRegistration, Me.txtClientTaxId, Me.txtCompanyName, Me.txtContact, Me.txtCustomer, Me.txtDeliveryAddress, Me.txtDeliveryDate, Me.txtDueDate, Me.txtLegalInfo, Me.txtNotes, Me.txtPaymentMode, Me.txtReferenceNumber})
+        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.CustomerNameBox, Me.ItemQuantityBox, Me.ItemTotalBox, Me.FooterNoteLabel, Me.txtAddress, Me.FieldBox01, Me.FieldBox02, Me.FieldBox03, Me.FieldBox04, Me.FieldBox05, Me.FieldBox06, Me.FieldBox07, Me.FieldBox08, Me.FieldBox09, Me.FieldBox10, Me.FieldBox11, Me.FieldBox12, Me.FieldBox13, Me.FieldBox14, Me.FieldBox15, Me.FieldBox16, Me.FieldBox17, Me.FieldBox18, Me.FieldBox19, Me.FieldBox20, Me.FieldBox21, Me.FieldBox22, Me.FieldBox23, Me.FieldBox24, Me.FieldBox25, Me.FieldBox26, Me.FieldBox27, Me.lblClientName, Me.lblDeliveryDate, Me.lblDueDate, Me.lblReference, Me.lblSubTitle, Me.lblTitle, Me.txtClientAddress, Me.txtClientCity, Me.txtClientName, Me.txtClientPhone, Me.txtClientRegistration, Me.txtClientTaxId, Me.txtCompanyName, Me.txtContact, Me.txtCustomer, Me.txtDeliveryAddress, Me.txtDeliveryDate, Me.txtDueDate, Me.txtLegalInfo, Me.txtNotes, Me.txtPaymentMode, Me.txtReferenceNumber})
         Me.PageHeader1.Height = 4.01!
         Me.PageHeader1.Name = "PageHeader1"
         Me.CustomerNameBox.Name = "CustomerNameBox"
@@ -456,83 +460,93 @@ Partial Public Class arReceiptA408
         Me.lblReference.Top = 2.42!
         Me.lblReference.Width = 2.40!
         Me.lblReference.Height = 0.2!
+        Me.lblSubTitle.Name = "lblSubTitle"
+        Me.lblSubTitle.Left = 0.00!
+        Me.lblSubTitle.Top = 2.64!
+        Me.lblSubTitle.Width = 2.40!
+        Me.lblSubTitle.Height = 0.2!
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Left = 2.50!
+        Me.lblTitle.Top = 2.64!
+        Me.lblTitle.Width = 2.40!
+        Me.lblTitle.Height = 0.2!
         Me.txtClientAddress.Name = "txtClientAddress"
-        Me.txtClientAddress.Left = 0.00!
+        Me.txtClientAddress.Left = 5.00!
         Me.txtClientAddress.Top = 2.64!
         Me.txtClientAddress.Width = 2.40!
         Me.txtClientAddress.Height = 0.2!
         Me.txtClientCity.Name = "txtClientCity"
-        Me.txtClientCity.Left = 2.50!
-        Me.txtClientCity.Top = 2.64!
+        Me.txtClientCity.Left = 0.00!
+        Me.txtClientCity.Top = 2.86!
         Me.txtClientCity.Width = 2.40!
         Me.txtClientCity.Height = 0.2!
         Me.txtClientName.Name = "txtClientName"
-        Me.txtClientName.Left = 5.00!
-        Me.txtClientName.Top = 2.64!
+        Me.txtClientName.Left = 2.50!
+        Me.txtClientName.Top = 2.86!
         Me.txtClientName.Width = 2.40!
         Me.txtClientName.Height = 0.2!
         Me.txtClientPhone.Name = "txtClientPhone"
-        Me.txtClientPhone.Left = 0.00!
+        Me.txtClientPhone.Left = 5.00!
         Me.txtClientPhone.Top = 2.86!
         Me.txtClientPhone.Width = 2.40!
         Me.txtClientPhone.Height = 0.2!
         Me.txtClientRegistration.Name = "txtClientRegistration"
-        Me.txtClientRegistration.Left = 2.50!
-        Me.txtClientRegistration.Top = 2.86!
+        Me.txtClientRegistration.Left = 0.00!
+        Me.txtClientRegistration.Top = 3.08!
         Me.txtClientRegistration.Width = 2.40!
         Me.txtClientRegistration.Height = 0.2!
         Me.txtClientTaxId.Name = "txtClientTaxId"
-        Me.txtClientTaxId.Left = 5.00!
-        Me.txtClientTaxId.Top = 2.86!
+        Me.txtClientTaxId.Left = 2.50!
+        Me.txtClientTaxId.Top = 3.08!
         Me.txtClientTaxId.Width = 2.40!
         Me.txtClientTaxId.Height = 0.2!
         Me.txtCompanyName.Name = "txtCompanyName"
-        Me.txtCompanyName.Left = 0.00!
+        Me.txtCompanyName.Left = 5.00!
         Me.txtCompanyName.Top = 3.08!
         Me.txtCompanyName.Width = 2.40!
         Me.txtCompanyName.Height = 0.2!
         Me.txtContact.Name = "txtContact"
-        Me.txtContact.Left = 2.50!
-        Me.txtContact.Top = 3.08!
+        Me.txtContact.Left = 0.00!
+        Me.txtContact.Top = 3.30!
         Me.txtContact.Width = 2.40!
         Me.txtContact.Height = 0.2!
         Me.txtCustomer.Name = "txtCustomer"
-        Me.txtCustomer.Left = 5.00!
-        Me.txtCustomer.Top = 3.08!
+        Me.txtCustomer.Left = 2.50!
+        Me.txtCustomer.Top = 3.30!
         Me.txtCustomer.Width = 2.40!
         Me.txtCustomer.Height = 0.2!
         Me.txtDeliveryAddress.Name = "txtDeliveryAddress"
-        Me.txtDeliveryAddress.Left = 0.00!
+        Me.txtDeliveryAddress.Left = 5.00!
         Me.txtDeliveryAddress.Top = 3.30!
         Me.txtDeliveryAddress.Width = 2.40!
         Me.txtDeliveryAddress.Height = 0.2!
         Me.txtDeliveryDate.Name = "txtDeliveryDate"
-        Me.txtDeliveryDate.Left = 2.50!
-        Me.txtDeliveryDate.Top = 3.30!
+        Me.txtDeliveryDate.Left = 0.00!
+        Me.txtDeliveryDate.Top = 3.52!
         Me.txtDeliveryDate.Width = 2.40!
         Me.txtDeliveryDate.Height = 0.2!
         Me.txtDueDate.Name = "txtDueDate"
-        Me.txtDueDate.Left = 5.00!
-        Me.txtDueDate.Top = 3.30!
+        Me.txtDueDate.Left = 2.50!
+        Me.txtDueDate.Top = 3.52!
         Me.txtDueDate.Width = 2.40!
         Me.txtDueDate.Height = 0.2!
         Me.txtLegalInfo.Name = "txtLegalInfo"
-        Me.txtLegalInfo.Left = 0.00!
+        Me.txtLegalInfo.Left = 5.00!
         Me.txtLegalInfo.Top = 3.52!
         Me.txtLegalInfo.Width = 2.40!
         Me.txtLegalInfo.Height = 0.2!
         Me.txtNotes.Name = "txtNotes"
-        Me.txtNotes.Left = 2.50!
-        Me.txtNotes.Top = 3.52!
+        Me.txtNotes.Left = 0.00!
+        Me.txtNotes.Top = 3.74!
         Me.txtNotes.Width = 2.40!
         Me.txtNotes.Height = 0.2!
         Me.txtPaymentMode.Name = "txtPaymentMode"
-        Me.txtPaymentMode.Left = 5.00!
-        Me.txtPaymentMode.Top = 3.52!
+        Me.txtPaymentMode.Left = 2.50!
+        Me.txtPaymentMode.Top = 3.74!
         Me.txtPaymentMode.Width = 2.40!
         Me.txtPaymentMode.Height = 0.2!
         Me.txtReferenceNumber.Name = "txtReferenceNumber"
-        Me.txtReferenceNumber.Left = 0.00!
+        Me.txtReferenceNumber.Left = 5.00!
         Me.txtReferenceNumber.Top = 3.74!
         Me.txtReferenceNumber.Width = 2.40!
         Me.txtReferenceNumber.Height = 0.2!

@@ -45,17 +45,17 @@ Partial Public Class arReceiptA409
                 Case 2
                     LabelReceiptPayment.Text = StringTable2.GetString(325644)
                 Case 3
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
                 Case 4
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
                 Case 5
                     LabelReceiptPayment.Text = StringTable2.GetString(325741)
                 Case 6
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
                 Case 7
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
                 Case 8
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
             End Select
         End If
 

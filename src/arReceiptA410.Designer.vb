@@ -69,11 +69,19 @@ Partial Public Class arReceiptA410
     Friend WithEvents txtInvoiceNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLine4Frt As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLine4ModT As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountAccount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountGPCS As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountGSTax As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents txtLineAmountLineAllowance As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountNumberOfDecimals As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountPSTax As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents txtLineAmountProductTax As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents txtLineAmountRegister As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountSerialReferenceNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountServiceCodeLine1 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountServiceCodeLine2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountTag As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents txtLineAmountUnitOfMeasurement As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtNetAmount As DataDynamics.ActiveReports.TextBox
@@ -165,11 +173,19 @@ Partial Public Class arReceiptA410
         Me.txtInvoiceNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtLine4Frt = New DataDynamics.ActiveReports.TextBox()
         Me.txtLine4ModT = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountAccount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountGPCS = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountGSTax = New DataDynamics.ActiveReports.CheckBox()
+        Me.txtLineAmountLineAllowance = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountNumberOfDecimals = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountPSTax = New DataDynamics.ActiveReports.CheckBox()
+        Me.txtLineAmountProductTax = New DataDynamics.ActiveReports.CheckBox()
         Me.txtLineAmountRegister = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountSerialReferenceNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountServiceCodeLine1 = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountServiceCodeLine2 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountTag = New DataDynamics.ActiveReports.CheckBox()
         Me.txtLineAmountUnitOfMeasurement = New DataDynamics.ActiveReports.TextBox()
         Me.txtNetAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtRate = New DataDynamics.ActiveReports.TextBox()
@@ -511,8 +527,8 @@ Partial Public Class arReceiptA410
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtAmountDue, Me.txtAmountText, Me.txtFreight, Me.txtImportTariffNumberCode1, Me.txtInvoiceNumber, Me.txtLine4Frt, Me.txtLine4ModT, Me.txtLineAmountNumberOfDecimals, Me.txtLineAmountRegister, Me.txtLineAmountSerialReferenceNumber, Me.txtLineAmountServiceCodeLine1, Me.txtLineAmountServiceCodeLine2, Me.txtLineAmountUnitOfMeasurement, Me.txtNetAmount, Me.txtRate, Me.txtRemarks, Me.txtSubtotal, Me.txtTax})
-        Me.PageFooter1.Height = 1.59!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtAmountDue, Me.txtAmountText, Me.txtFreight, Me.txtImportTariffNumberCode1, Me.txtInvoiceNumber, Me.txtLine4Frt, Me.txtLine4ModT, Me.txtLineAmount, Me.txtLineAmountAccount, Me.txtLineAmountGPCS, Me.txtLineAmountGSTax, Me.txtLineAmountLineAllowance, Me.txtLineAmountNumberOfDecimals, Me.txtLineAmountPSTax, Me.txtLineAmountProductTax, Me.txtLineAmountRegister, Me.txtLineAmountSerialReferenceNumber, Me.txtLineAmountServiceCodeLine1, Me.txtLineAmountServiceCodeLine2, Me.txtLineAmountTag, Me.txtLineAmountUnitOfMeasurement, Me.txtNetAmount, Me.txtRate, Me.txtRemarks, Me.txtSubtotal, Me.txtTax})
+        Me.PageFooter1.Height = 2.03!
         Me.PageFooter1.Name = "PageFooter1"
         Me.txtDiscount.Name = "txtDiscount"
         Me.txtDiscount.Left = 0.00!
@@ -554,59 +570,99 @@ Partial Public Class arReceiptA410
         Me.txtLine4ModT.Top = 0.44!
         Me.txtLine4ModT.Width = 2.40!
         Me.txtLine4ModT.Height = 0.2!
+        Me.txtLineAmount.Name = "txtLineAmount"
+        Me.txtLineAmount.Left = 5.00!
+        Me.txtLineAmount.Top = 0.44!
+        Me.txtLineAmount.Width = 2.40!
+        Me.txtLineAmount.Height = 0.2!
+        Me.txtLineAmountAccount.Name = "txtLineAmountAccount"
+        Me.txtLineAmountAccount.Left = 0.00!
+        Me.txtLineAmountAccount.Top = 0.66!
+        Me.txtLineAmountAccount.Width = 2.40!
+        Me.txtLineAmountAccount.Height = 0.2!
+        Me.txtLineAmountGPCS.Name = "txtLineAmountGPCS"
+        Me.txtLineAmountGPCS.Left = 2.50!
+        Me.txtLineAmountGPCS.Top = 0.66!
+        Me.txtLineAmountGPCS.Width = 2.40!
+        Me.txtLineAmountGPCS.Height = 0.2!
+        Me.txtLineAmountGSTax.Name = "txtLineAmountGSTax"
+        Me.txtLineAmountGSTax.Left = 5.00!
+        Me.txtLineAmountGSTax.Top = 0.66!
+        Me.txtLineAmountGSTax.Width = 2.40!
+        Me.txtLineAmountGSTax.Height = 0.2!
+        Me.txtLineAmountLineAllowance.Name = "txtLineAmountLineAllowance"
+        Me.txtLineAmountLineAllowance.Left = 0.00!
+        Me.txtLineAmountLineAllowance.Top = 0.88!
+        Me.txtLineAmountLineAllowance.Width = 2.40!
+        Me.txtLineAmountLineAllowance.Height = 0.2!
         Me.txtLineAmountNumberOfDecimals.Name = "txtLineAmountNumberOfDecimals"
-        Me.txtLineAmountNumberOfDecimals.Left = 5.00!
-        Me.txtLineAmountNumberOfDecimals.Top = 0.44!
+        Me.txtLineAmountNumberOfDecimals.Left = 2.50!
+        Me.txtLineAmountNumberOfDecimals.Top = 0.88!
         Me.txtLineAmountNumberOfDecimals.Width = 2.40!
         Me.txtLineAmountNumberOfDecimals.Height = 0.2!
+        Me.txtLineAmountPSTax.Name = "txtLineAmountPSTax"
+        Me.txtLineAmountPSTax.Left = 5.00!
+        Me.txtLineAmountPSTax.Top = 0.88!
+        Me.txtLineAmountPSTax.Width = 2.40!
+        Me.txtLineAmountPSTax.Height = 0.2!
+        Me.txtLineAmountProductTax.Name = "txtLineAmountProductTax"
+        Me.txtLineAmountProductTax.Left = 0.00!
+        Me.txtLineAmountProductTax.Top = 1.10!
+        Me.txtLineAmountProductTax.Width = 2.40!
+        Me.txtLineAmountProductTax.Height = 0.2!
         Me.txtLineAmountRegister.Name = "txtLineAmountRegister"
-        Me.txtLineAmountRegister.Left = 0.00!
-        Me.txtLineAmountRegister.Top = 0.66!
+        Me.txtLineAmountRegister.Left = 2.50!
+        Me.txtLineAmountRegister.Top = 1.10!
         Me.txtLineAmountRegister.Width = 2.40!
         Me.txtLineAmountRegister.Height = 0.2!
         Me.txtLineAmountSerialReferenceNumber.Name = "txtLineAmountSerialReferenceNumber"
-        Me.txtLineAmountSerialReferenceNumber.Left = 2.50!
-        Me.txtLineAmountSerialReferenceNumber.Top = 0.66!
+        Me.txtLineAmountSerialReferenceNumber.Left = 5.00!
+        Me.txtLineAmountSerialReferenceNumber.Top = 1.10!
         Me.txtLineAmountSerialReferenceNumber.Width = 2.40!
         Me.txtLineAmountSerialReferenceNumber.Height = 0.2!
         Me.txtLineAmountServiceCodeLine1.Name = "txtLineAmountServiceCodeLine1"
-        Me.txtLineAmountServiceCodeLine1.Left = 5.00!
-        Me.txtLineAmountServiceCodeLine1.Top = 0.66!
+        Me.txtLineAmountServiceCodeLine1.Left = 0.00!
+        Me.txtLineAmountServiceCodeLine1.Top = 1.32!
         Me.txtLineAmountServiceCodeLine1.Width = 2.40!
         Me.txtLineAmountServiceCodeLine1.Height = 0.2!
         Me.txtLineAmountServiceCodeLine2.Name = "txtLineAmountServiceCodeLine2"
-        Me.txtLineAmountServiceCodeLine2.Left = 0.00!
-        Me.txtLineAmountServiceCodeLine2.Top = 0.88!
+        Me.txtLineAmountServiceCodeLine2.Left = 2.50!
+        Me.txtLineAmountServiceCodeLine2.Top = 1.32!
         Me.txtLineAmountServiceCodeLine2.Width = 2.40!
         Me.txtLineAmountServiceCodeLine2.Height = 0.2!
+        Me.txtLineAmountTag.Name = "txtLineAmountTag"
+        Me.txtLineAmountTag.Left = 5.00!
+        Me.txtLineAmountTag.Top = 1.32!
+        Me.txtLineAmountTag.Width = 2.40!
+        Me.txtLineAmountTag.Height = 0.2!
         Me.txtLineAmountUnitOfMeasurement.Name = "txtLineAmountUnitOfMeasurement"
-        Me.txtLineAmountUnitOfMeasurement.Left = 2.50!
-        Me.txtLineAmountUnitOfMeasurement.Top = 0.88!
+        Me.txtLineAmountUnitOfMeasurement.Left = 0.00!
+        Me.txtLineAmountUnitOfMeasurement.Top = 1.54!
         Me.txtLineAmountUnitOfMeasurement.Width = 2.40!
         Me.txtLineAmountUnitOfMeasurement.Height = 0.2!
         Me.txtNetAmount.Name = "txtNetAmount"
-        Me.txtNetAmount.Left = 5.00!
-        Me.txtNetAmount.Top = 0.88!
+        Me.txtNetAmount.Left = 2.50!
+        Me.txtNetAmount.Top = 1.54!
         Me.txtNetAmount.Width = 2.40!
         Me.txtNetAmount.Height = 0.2!
         Me.txtRate.Name = "txtRate"
-        Me.txtRate.Left = 0.00!
-        Me.txtRate.Top = 1.10!
+        Me.txtRate.Left = 5.00!
+        Me.txtRate.Top = 1.54!
         Me.txtRate.Width = 2.40!
         Me.txtRate.Height = 0.2!
         Me.txtRemarks.Name = "txtRemarks"
-        Me.txtRemarks.Left = 2.50!
-        Me.txtRemarks.Top = 1.10!
+        Me.txtRemarks.Left = 0.00!
+        Me.txtRemarks.Top = 1.76!
         Me.txtRemarks.Width = 2.40!
         Me.txtRemarks.Height = 0.2!
         Me.txtSubtotal.Name = "txtSubtotal"
-        Me.txtSubtotal.Left = 5.00!
-        Me.txtSubtotal.Top = 1.10!
+        Me.txtSubtotal.Left = 2.50!
+        Me.txtSubtotal.Top = 1.76!
         Me.txtSubtotal.Width = 2.40!
         Me.txtSubtotal.Height = 0.2!
         Me.txtTax.Name = "txtTax"
-        Me.txtTax.Left = 0.00!
-        Me.txtTax.Top = 1.32!
+        Me.txtTax.Left = 5.00!
+        Me.txtTax.Top = 1.76!
         Me.txtTax.Width = 2.40!
         Me.txtTax.Height = 0.2!
         Me.Sections.Add(Me.PageHeader1)
