@@ -54,7 +54,7 @@ Partial Public Class arReceiptA404
                 Me.txtCurrentDue.Text = Format(CDbl(FI.txtBalance.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted current due, so any rounding done by the
                 ' format carries into the words.
-                Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(AmountInWords(CDbl(Me.txtCurrentDue.Text)))
+                Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(Me.txtCurrentDue.Text)))
             Else
                 ' With amounts hidden, each amount box shows the form's blank placeholder, but the
                 ' customer name is still printed.

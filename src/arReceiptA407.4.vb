@@ -46,7 +46,7 @@ Partial Public Class arReceiptA407
                     End If
 
                     txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
-                    txtTotalLetras.Text = StringDateHelpers.ConvertCharacterSet(NumeroALetras(CDbl(txtTotal.Text)))
+                    txtTotalLetras.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(txtTotal.Text)))
 
                     If ._chkPrintDescription.Checked Then
                         ' Removes every occurrence of the string before trimming the result.

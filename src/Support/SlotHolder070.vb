@@ -1,0 +1,19 @@
+Namespace Global.Support
+Friend NotInheritable Class SlotHolder070
+    ''' <summary>
+    ''' The text with its leading and trailing spaces removed, so a text of spaces counts as empty;
+    ''' Nothing gives "" (Trim).
+    ''' </summary>
+    Friend Shared Function Invoke(ByVal text As String) As String
+        Return Strings.Trim(text)
+    End Function
+
+    Friend Shared Function Apply(ByVal text As String) As String
+        Return Invoke(text)
+    End Function
+
+    Friend Shared Function ToText(ByVal text As String) As String
+        Return Invoke(text)
+    End Function
+End Class
+End Namespace
