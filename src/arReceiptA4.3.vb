@@ -69,7 +69,7 @@ Partial Public Class arReceiptA4
             Else
                 txtDescription.Text = Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181752)).Value))
             End If
-            ' The note is appended only when this cell is non-blank and ShowNote is set.
+            ' The note is appended only when this cell is non-blank and chkAppendNote is set.
             If Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181756)).Value)) <> "" Then
                 If CBool(.chkAppendNote.Checked) Then
                     txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181772)).Value))

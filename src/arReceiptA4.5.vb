@@ -202,7 +202,7 @@ Partial Public Class arReceiptA4
         invoice = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(Me.txtDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ' The description goes to both txtDescription and rtbDescription. Only rtbDescription's
-        ' visibility is tied to chkShowDescription below.
+        ' visibility is tied to _chkPrintDescription below.
         ClosingHolder.Invoke(Me.rtbDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ProtectedSelfHolder040.Invoke(Me.txtCheckNumber, SelfHolder042.Apply(Holder045.Invoke(invoice._bankRefTextBox)))
         ' txtAmount is blanked explicitly when this check fails, so a value left from an earlier

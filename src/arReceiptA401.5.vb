@@ -18,7 +18,7 @@ Partial Public Class arReceiptA401
 
         ' This tests the standard-title checkbox. One branch always uses the fixed titles from
         ' StringTable2. In the other branch, cases 3, 4, 6, 7 and 8 take the user's text from
-        ' txtCustomTitle instead. In both branches lblCopy gets one of two strings, depending only
+        ' _headerBillOneTextBox instead. In both branches lblCopy gets one of two strings, depending only
         ' on the case.
         Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(185816)
         If flag Then
@@ -102,7 +102,7 @@ Partial Public Class arReceiptA401
             If flag Then TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
         End If
 
-        ' With the product logo present and chkShowLogo checked, picLogo loads that file and the
+        ' With the product logo present and _showLogoCheckBox checked, picLogo loads that file and the
         ' four company text boxes are left as designed. Every other path uses either the second
         ' path or LogoImageHolder.LogoImage, and then resizes the company boxes with values read
         ' from resources.

@@ -49,7 +49,7 @@ Partial Public Class arReceiptA402
             ' It only grows when prices are shown.
             _runningTotal = _runningTotal + DoubleConverter.Invoke(TextConverter.Invoke(fldAmount))
         Else
-            ' When prices are hidden, all three fields show BlankAmount and the running total is
+            ' When prices are hidden, all three fields show txtEmptyValue and the running total is
             ' left unchanged.
             With frmInvoiceDetail
                 ProtectedSelfHolder040.Invoke(fldPrice, Holder045.Invoke(.txtEmptyValue))

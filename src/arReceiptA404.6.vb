@@ -13,7 +13,7 @@ Partial Public Class arReceiptA404
         Dim webText As String
         Dim parts As String()
         Dim detailForm As frmInvoiceDetail
-        ' chkReceiptType is turned into 1 or 0 and compared with a stored number. The result picks
+        ' _headerBillOneCheckBox is turned into 1 or 0 and compared with a stored number. The result picks
         ' one of the two title tables below.
         Dim showBlock As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(198116))
         If showBlock Then
@@ -60,7 +60,7 @@ Partial Public Class arReceiptA404
             End Select
         Else
             ' This branch never sets txtSubtitle. Cases 2, 3, 4, 6, 7 and 8 print whatever is
-            ' typed in the form's txtDocumentTitle, and only 0, 1 and 5 use fixed strings. Case 5
+            ' typed in the form's _headerBillOneTextBox, and only 0, 1 and 5 use fixed strings. Case 5
             ' uses a different string from case 5 in the branch above.
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(198140)
                 Case 0
@@ -101,12 +101,12 @@ Partial Public Class arReceiptA404
 
         ' In VB "=" binds tighter than "And", so this reads as (_reportSeed = value) And (content
         ' test). And does not short-circuit, so both operands always run. The test runs on the
-        ' SlotHolder070 form of txtContent1, but the raw Holder045 text is what gets printed.
+        ' SlotHolder070 form of _headerInvoiceTextBox, but the raw Holder045 text is what gets printed.
         showBlock = _reportSeed = ResourceReader.ReadInt32(198156) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(198160) <> 0) = ResourceReader.ReadInt32(198164), 1, 0) = ResourceReader.ReadInt32(198168))
         If showBlock Then
             TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
         Else
-            ' This is tried only when the txtContent1 test fails. If this test also fails,
+            ' This is tried only when the _headerInvoiceTextBox test fails. If this test also fails,
             ' txtContent is not written.
             showBlock = (If(_reportSeed = ResourceReader.ReadInt32(198172), 1, 0) = ResourceReader.ReadInt32(198176)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(198180) <> 0) = ResourceReader.ReadInt32(198184), 1, 0) = ResourceReader.ReadInt32(198188))
             If showBlock Then
@@ -115,7 +115,7 @@ Partial Public Class arReceiptA404
         End If
 
         ' The logo path joins DatabaseModule.MessageText with the product's LogoFileName. It is
-        ' built once for the test and again for the load. When this test passes and chkShowLogo is
+        ' built once for the test and again for the load. When this test passes and _showLogoCheckBox is
         ' ticked, the four InstanceHolder126 calls on the company text boxes are skipped; every
         ' other path makes them.
         showBlock = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
@@ -305,7 +305,7 @@ Partial Public Class arReceiptA404
         ' ReportContext.ActiveDocument.InvoiceDetail.
         detailForm = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm._invoiceIdTextBox)))
-        ' The barcode receives the receipt number whether or not chkBarcode is ticked; only its
+        ' The barcode receives the receipt number whether or not _printBarcodeCheckBox is ticked; only its
         ' visibility depends on that box.
         ClosingHolder.Invoke(bcReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm._invoiceIdTextBox)))
         ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Execute(Holder045.Invoke(detailForm._remarkTextBox)))

@@ -49,7 +49,7 @@ Partial Public Class arReceiptA405
             End Select
         Else
             ' Cases 0, 1, 2 and 5 use the same title keys as the official branch. Cases 3, 4, 6, 7
-            ' and 8 take the title from the form's txtReceiptCaption instead. The subtitle key per
+            ' and 8 take the title from the form's _headerBillOneTextBox instead. The subtitle key per
             ' case follows the official branch.
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(201228)
                 Case 0
@@ -100,7 +100,7 @@ Partial Public Class arReceiptA405
             End If
         End If
         ' The product's logo file name, joined with DatabaseModule.MessageText, is tested first.
-        ' chkPrintLogo is consulted only when that test passes. When it fails, or the box is
+        ' _showLogoCheckBox is consulted only when that test passes. When it fails, or the box is
         ' unchecked, the picture falls back to the image at key 295691 and then to
         ' LogoImageHolder.LogoImage.
         blnCondition = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile))

@@ -282,7 +282,7 @@ Partial Public Class arReceiptA408
         ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm._customerAddressTextBox))))
         ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm._customerAmphurTextBox))))
         ProtectedSelfHolder040.Invoke(txtClientPhone, DayHolder.Run("", Holder045.Invoke(detailForm._telephoneTextBox)))
-        ' The test reads txtClientAddress but the value copied is txtAddress. With no else,
+        ' The test reads _customerAddressTextBox but the value copied is _addressTextBox. With no else,
         ' txtDeliveryAddress keeps its earlier text whenever the test fails.
         condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm._customerAddressTextBox), ResourceReader.ReadInt32(212012), ResourceReader.ReadInt32(212016) <> 0)
         If condition2 Then ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm._addressTextBox))

@@ -38,7 +38,7 @@ Partial Public Class arReceiptA409
         If blnOption Then
             With Support.ReportContext.ActiveDocument.InvoiceDetail
                 Support.ProtectedSelfHolder040.Apply(txtRate, Support.SlotHolder026.Invoke(Support.SharedHolder124.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(._dataGridView), _lineIndex)), Support.ResourceReader.ReadInt32(215396)))), Support.StringTable2.GetString(9062)))
-                ' ShowTax is read only when rates are shown.
+                ' chkShowTax is read only when rates are shown.
                 blnOption = Support.BatchHolder2.Apply(Support.ReportContext.ActiveDocument.InvoiceDetail.chkShowTax)
                 If blnOption Then
                     Support.ProtectedSelfHolder040.Apply(txtTax, Support.SlotHolder026.Invoke(Support.SharedHolder124.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(._dataGridView), _lineIndex)), Support.ResourceReader.ReadInt32(215400)))), Support.StringTable2.GetString(9062)))
@@ -52,7 +52,7 @@ Partial Public Class arReceiptA409
             _totalAmount += Support.DoubleConverter.Invoke(Support.TextConverter.Apply(txtAmount))
         Else
             With Support.ReportContext.ActiveDocument.InvoiceDetail
-                ' With rates hidden, all three money fields get the form's EmptyText.
+                ' With rates hidden, all three money fields get the form's txtEmptyValue.
                 Support.ProtectedSelfHolder040.Apply(txtRate, Support.Holder045.Apply(.txtEmptyValue))
                 Support.ProtectedSelfHolder040.Apply(txtTax, Support.Holder045.Apply(.txtEmptyValue))
                 Support.ProtectedSelfHolder040.Apply(txtAmount, Support.Holder045.Apply(.txtEmptyValue))

@@ -53,7 +53,7 @@ Partial Public Class arReceiptA410
         End If
 
         ' Moves to the grid row for the next detail, so the report must not print more details
-        ' than dgvItems has rows.
+        ' than _dataGridView has rows.
         _itemCount += Global.Support.ResourceReader.ReadInt32(219660)
 
     End Sub
