@@ -136,7 +136,7 @@ Partial Public Class arReceiptA4
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(181916) <> 0
                         Me.lblChequeNo.Visible = ResourceReader.ReadInt32(181920) <> 0
                 End Select
-                Me.txtPayableAccount.Text = .txtAccountNo.Text
+                Me.txtPayableAccount.Text = .txtBankAccountNo.Text
                 If RecordStore.Product.ShowLogo Then
                     If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                         ' Loads only when the logo option is on and the file exists under the

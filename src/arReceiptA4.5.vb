@@ -220,7 +220,7 @@ Partial Public Class arReceiptA4
         If SlotHolder078.Apply(PloverHolder.Invoke(invoice._customerNameTextBox), ResourceReader.ReadInt32(182512), ResourceReader.ReadInt32(182516) <> 0) Then
             ProtectedSelfHolder040.Invoke(Me.txtAddressValue, Holder045.Invoke(invoice._addressTextBox))
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtAccountNumber, DayHolder.Apply("", Holder045.Invoke(invoice.txtAccountNo)))
+        ProtectedSelfHolder040.Invoke(Me.txtAccountNumber, DayHolder.Apply("", Holder045.Invoke(invoice.txtBankAccountNo)))
         ProtectedSelfHolder040.Invoke(Me.txtBankName, DayHolder.Apply("", Holder045.Invoke(invoice._bankComboBox)))
         ' The due date passes through more conversions than the invoice date on the next line
         ' before formatting. Each date uses its own configured DateFormat entry.

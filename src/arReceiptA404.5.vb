@@ -51,7 +51,7 @@ Partial Public Class arReceiptA404
                 Else
                     Me.txtPaymentTotal_SUM.Text = Format(CDbl(FI._grandTotalTextBox.Text) - CDbl(Me.txtAR_PAYMENT.Text) - CDbl(Me.txtINV_DISCOUNT.Text), StringTable2.GetString(9062))
                 End If
-                Me.txtCurrentDue.Text = Format(CDbl(FI.txtBalance.Text), StringTable2.GetString(9062))
+                Me.txtCurrentDue.Text = Format(CDbl(FI.txtRemainPayment.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted current due, so any rounding done by the
                 ' format carries into the words.
                 Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(Me.txtCurrentDue.Text)))

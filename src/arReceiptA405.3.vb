@@ -111,7 +111,7 @@ Partial Public Class arReceiptA405
 				' The balance needs both the default setting and the form's own check box.
 				x = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowBalance)
 				If x Then
-					TextSetter.Invoke(lblBalance, SlotHolder026.Invoke(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtBalance), StringTable2.GetString(22572)))
+					TextSetter.Invoke(lblBalance, SlotHolder026.Invoke(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemainPayment), StringTable2.GetString(22572)))
 					Holder0452.Invoke(lblBalance, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(201212)))
 				End If
 			End If

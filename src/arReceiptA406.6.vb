@@ -224,7 +224,7 @@ Partial Public Class arReceiptA406
             Me.txtCustomerAddress.Text = frm._addressTextBox.Text
         End If
         Me.txtBuyerTaxCode.Text = "" & frm._customerTaxIdTextBox.Text
-        Me.txtBuyerAccount.Text = "" & frm.txtAccountNo.Text
+        Me.txtBuyerAccount.Text = "" & frm.txtBankAccountNo.Text
         ' The due date goes through several conversions before it is formatted. The delivery
         ' date is formatted directly. Each uses a date format read from resources.
         Me.txtDueDate.Text = "" & InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm._dateDuePicker)))), CType(ResourceReader.ReadInt32(205220), DateFormat))

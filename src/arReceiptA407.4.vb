@@ -75,7 +75,7 @@ Partial Public Class arReceiptA407
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208232) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208236) <> 0
                             txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtAccountNo.Text
+                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208240) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208244) <> 0
                         Case 3
@@ -84,7 +84,7 @@ Partial Public Class arReceiptA407
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208256) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208260) <> 0
                             txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtAccountNo.Text
+                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208264) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208268) <> 0
                         Case 4
@@ -93,7 +93,7 @@ Partial Public Class arReceiptA407
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208280) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208284) <> 0
                             txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtAccountNo.Text
+                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208288) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208292) <> 0
                     End Select

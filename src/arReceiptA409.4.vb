@@ -87,7 +87,7 @@ Partial Public Class arReceiptA409
                         ' Cases 2 to 4 also copy the bank and account and set the visibility of
                         ' their labels. Cases 0 and 1 leave those fields untouched.
                         Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm._bankComboBox))
-                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccountNo))
+                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtBankAccountNo))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215476) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215480) <> 0)
                     Case 3
@@ -96,7 +96,7 @@ Partial Public Class arReceiptA409
                         Support.SlotHolder053.Invoke(shpMethod3, Support.ConstantTable.ReadInt32(215492) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod4, Support.ConstantTable.ReadInt32(215496) <> 0)
                         Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm._bankComboBox))
-                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccountNo))
+                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtBankAccountNo))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215500) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215504) <> 0)
                     Case 4
@@ -105,7 +105,7 @@ Partial Public Class arReceiptA409
                         Support.SlotHolder053.Invoke(shpMethod3, Support.ConstantTable.ReadInt32(215516) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod4, Support.ConstantTable.ReadInt32(215520) <> 0)
                         Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm._bankComboBox))
-                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccountNo))
+                        Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtBankAccountNo))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215524) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215528) <> 0)
                 End Select
@@ -160,7 +160,7 @@ Partial Public Class arReceiptA409
         If bCheck Then
             ' The balance label is styled only when it is shown. When hidden it keeps the designed
             ' font.
-            Support.TextSetter.Invoke(lblBalance, Support.SlotHolder026.Apply(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtBalance), Support.StringTable2.GetString(22572)))
+            Support.TextSetter.Invoke(lblBalance, Support.SlotHolder026.Apply(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtRemainPayment), Support.StringTable2.GetString(22572)))
             Support.Holder0452.Invoke(lblBalance, Support.SharedHolder015.Apply(Support.StringTable2.GetString(295511), Support.ConstantTable.ReadSingle(215564)))
         End If
         Support.TextSetter.Invoke(lblCompanyName, Support.DayHolder.Apply("", Support.RecordStore.Product.CompanyName))

@@ -37,7 +37,7 @@ Partial Public Class arReceiptA410
                     Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(._discountTextBox)), Support.StringTable2.GetString(9062)))
                     Support.TextSetter.Invoke(txtRate, Support.InstanceHolder095.Run(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(._vatRateTextBox), Support.StringTable2.GetString(10647)))
                     Support.ProtectedSelfHolder040.Invoke(txtTax, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(._vatTextBox)), Support.StringTable2.GetString(9062)))
-                    Support.ProtectedSelfHolder040.Invoke(txtFreight, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtFreightAmount)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(txtFreight, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtFreight)), Support.StringTable2.GetString(9062)))
                     If Support.ReceiptHolder.Invoke(.cmbInvoiceType) = Support.ResourceReader.ReadInt32(219672) Then
                         ' This must run after txtDiscount, txtTax and txtFreight are set, because
                         ' it reads them back from this report rather than from the form. Example:
@@ -48,7 +48,7 @@ Partial Public Class arReceiptA410
                         ' (100 - 10 - 5) this gives 85.
                         Support.ProtectedSelfHolder040.Invoke(txtNetAmount, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(._netTotalTextBox)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtTax)), Support.StringTable2.GetString(9062)))
                     End If
-                    Support.ProtectedSelfHolder040.Invoke(txtAmountDue, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtBalance)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(txtAmountDue, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtRemainPayment)), Support.StringTable2.GetString(9062)))
                     ' This depends on txtAmountDue being set on the line above, because the
                     ' wording is built from that report field's formatted text, not from the form.
                     Support.ProtectedSelfHolder040.Invoke(txtAmountText, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Run(Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtAmountDue)))))
@@ -76,7 +76,7 @@ Partial Public Class arReceiptA410
                             Support.SlotHolder053.Invoke(Me.txtLineAmountProductTax, (Support.ResourceReader.ReadInt32(219712) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountGSTax, (Support.ResourceReader.ReadInt32(219716) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountPSTax, (Support.ResourceReader.ReadInt32(219720) <> 0))
-                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtAccountNo))
+                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtBankAccountNo))
                             Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmount, Support.Holder045.Invoke(.txtLineAmount))
                             Support.Holder009.Invoke(txtLineAmountLineAllowance, (Support.ResourceReader.ReadInt32(219724) <> 0))
                             Support.Holder009.Invoke(txtLineAmountGPCS, (Support.ResourceReader.ReadInt32(219728) <> 0))
@@ -85,7 +85,7 @@ Partial Public Class arReceiptA410
                             Support.SlotHolder053.Invoke(Me.txtLineAmountProductTax, (Support.ResourceReader.ReadInt32(219736) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountGSTax, (Support.ResourceReader.ReadInt32(219740) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountPSTax, (Support.ResourceReader.ReadInt32(219744) <> 0))
-                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtAccountNo))
+                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtBankAccountNo))
                             Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmount, Support.Holder045.Invoke(.txtLineAmount))
                             Support.Holder009.Invoke(txtLineAmountLineAllowance, (Support.ResourceReader.ReadInt32(219748) <> 0))
                             Support.Holder009.Invoke(txtLineAmountGPCS, (Support.ResourceReader.ReadInt32(219752) <> 0))
@@ -94,7 +94,7 @@ Partial Public Class arReceiptA410
                             Support.SlotHolder053.Invoke(Me.txtLineAmountProductTax, (Support.ResourceReader.ReadInt32(219760) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountGSTax, (Support.ResourceReader.ReadInt32(219764) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountPSTax, (Support.ResourceReader.ReadInt32(219768) <> 0))
-                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtAccountNo))
+                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtBankAccountNo))
                             Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmount, Support.Holder045.Invoke(.txtLineAmount))
                             Support.Holder009.Invoke(txtLineAmountLineAllowance, (Support.ResourceReader.ReadInt32(219772) <> 0))
                             Support.Holder009.Invoke(txtLineAmountGPCS, (Support.ResourceReader.ReadInt32(219776) <> 0))
