@@ -49,7 +49,7 @@ Partial Public Class arReceiptA405
             End Select
         Else
             ' Cases 0, 1, 2 and 5 use the same title keys as the official branch. Cases 3, 4, 6, 7
-            ' and 8 take the title from the form's txtReceiptCaption instead. The subtitle key per
+            ' and 8 take the title from the form's _headerBillOneTextBox instead. The subtitle key per
             ' case follows the official branch.
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(201228)
                 Case 0
@@ -62,22 +62,22 @@ Partial Public Class arReceiptA405
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325644))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 3
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 4
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 5
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 6
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 7
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptCaption)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
             End Select
         End If
@@ -100,7 +100,7 @@ Partial Public Class arReceiptA405
             End If
         End If
         ' The product's logo file name, joined with DatabaseModule.MessageText, is tested first.
-        ' chkPrintLogo is consulted only when that test passes. When it fails, or the box is
+        ' _showLogoCheckBox is consulted only when that test passes. When it fails, or the box is
         ' unchecked, the picture falls back to the image at key 295691 and then to
         ' LogoImageHolder.LogoImage.
         blnCondition = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile))

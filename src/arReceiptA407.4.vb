@@ -46,7 +46,7 @@ Partial Public Class arReceiptA407
                     End If
 
                     txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
-                    txtTotalLetras.Text = StringDateHelpers.ConvertCharacterSet(NumeroALetras(CDbl(txtTotal.Text)))
+                    txtTotalLetras.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(txtTotal.Text)))
 
                     If ._chkPrintDescription.Checked Then
                         ' Removes every occurrence of the string before trimming the result.
@@ -75,7 +75,7 @@ Partial Public Class arReceiptA407
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208232) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208236) <> 0
                             txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtAccountNo.Text
+                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208240) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208244) <> 0
                         Case 3
@@ -84,7 +84,7 @@ Partial Public Class arReceiptA407
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208256) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208260) <> 0
                             txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtAccountNo.Text
+                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208264) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208268) <> 0
                         Case 4
@@ -93,7 +93,7 @@ Partial Public Class arReceiptA407
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208280) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208284) <> 0
                             txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtAccountNo.Text
+                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208288) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208292) <> 0
                     End Select
@@ -148,9 +148,9 @@ Partial Public Class arReceiptA407
 
         Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex
             Case ResourceReader.ReadInt32(208328)
-                lblNumeroDocumento.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtNumeroDocumento.Text & StringTable2.GetString(10647)
+                lblNumeroDocumento.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
             Case Else
-                lblNumeroDocumento.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtNumeroDocumento.Text & StringTable2.GetString(10647)
+                lblNumeroDocumento.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End Select
 
         txtDireccionMatriz.Text = "" & Trim(RecordStore.Product.Address)
