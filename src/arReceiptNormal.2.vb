@@ -18,7 +18,7 @@ Partial Public Class arReceiptNormal
         Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(225456)
         ' Only receipt types 0 and 1 are handled; any other type leaves txtReceiptTitle with its
         ' layout text. In the second branch, both types take the same custom title from
-        ' txtCustomTitle.
+        ' _headerBillOneTextBox.
         If flag Then
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
@@ -29,9 +29,9 @@ Partial Public Class arReceiptNormal
         Else
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
-                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 1
-                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
             End Select
         End If
 

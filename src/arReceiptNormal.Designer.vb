@@ -267,19 +267,26 @@ Partial Public Class arReceiptNormal
         Me.PageFooterSection.Height = 0.25!
         Me.PageFooterSection.Name = "PageFooterSection"
         Me.txtCustomerInfo = New DataDynamics.ActiveReports.TextBox()
+        Me.txtReceiptTitle = New DataDynamics.ActiveReports.TextBox()
         '
         'PageHeaderSection: the controls that the code fills
         '
-        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtCustomerInfo})
+        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtCustomerInfo, Me.txtReceiptTitle})
         Me.PageHeaderSection.Height = 2.00!
         Me.txtCustomerInfo.Name = "txtCustomerInfo"
         Me.txtCustomerInfo.Left = 0.00!
         Me.txtCustomerInfo.Top = 1.75!
         Me.txtCustomerInfo.Width = 2.40!
         Me.txtCustomerInfo.Height = 0.20!
+        Me.txtReceiptTitle.Name = "txtReceiptTitle"
+        Me.txtReceiptTitle.Left = 2.50!
+        Me.txtReceiptTitle.Top = 1.75!
+        Me.txtReceiptTitle.Width = 2.40!
+        Me.txtReceiptTitle.Height = 0.20!
         Me.Sections.Add(Me.PageHeaderSection)
         Me.Sections.Add(Me.DetailSection)
         Me.Sections.Add(Me.PageFooterSection)
     End Sub
     Friend WithEvents txtCustomerInfo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtReceiptTitle As DataDynamics.ActiveReports.TextBox
 End Class

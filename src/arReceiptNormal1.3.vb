@@ -28,9 +28,9 @@ Partial Public Class arReceiptNormal1
             ' title is set at all. Values other than 0 or 1 set none.
             Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 1
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCustomTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
             End Select
         End If
 

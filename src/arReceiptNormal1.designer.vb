@@ -99,6 +99,7 @@ Partial Public Class arReceiptNormal1
     Friend WithEvents lblInvoiceDate As DataDynamics.ActiveReports.Label
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents txtCompanyInfo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTitle As DataDynamics.ActiveReports.TextBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -144,6 +145,7 @@ Partial Public Class arReceiptNormal1
         Me.lblInvoiceDate = New DataDynamics.ActiveReports.Label()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
         Me.txtCompanyInfo = New DataDynamics.ActiveReports.TextBox()
+        Me.txtTitle = New DataDynamics.ActiveReports.TextBox()
         '
         'PageHeaderSection
         '
@@ -268,7 +270,7 @@ Partial Public Class arReceiptNormal1
         '
         'DetailSection
         '
-        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAddress, Me.txtCompanyName, Me.txtVatNumber, Me.txtInvoiceNumber, Me.txtCancelledNumber, Me.txtCustomerCode, Me.txtCustomerName, Me.txtCustomerStreet, Me.lblDeliveryAddress, Me.txtDeliveryAddress, Me.txtCustomerProfession, Me.txtCustomerLocation, Me.txtInvoiceDate, Me.lblInvoiceDate, Me.picLogo, Me.txtCompanyInfo})
+        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAddress, Me.txtCompanyName, Me.txtVatNumber, Me.txtInvoiceNumber, Me.txtCancelledNumber, Me.txtCustomerCode, Me.txtCustomerName, Me.txtCustomerStreet, Me.lblDeliveryAddress, Me.txtDeliveryAddress, Me.txtCustomerProfession, Me.txtCustomerLocation, Me.txtInvoiceDate, Me.lblInvoiceDate, Me.picLogo, Me.txtCompanyInfo, Me.txtTitle})
         Me.DetailSection.Height = 1.50!
         Me.DetailSection.Name = "DetailSection"
         Me.txtAddress.Name = "txtAddress"
@@ -351,6 +353,11 @@ Partial Public Class arReceiptNormal1
         Me.txtCompanyInfo.Top = 1.25!
         Me.txtCompanyInfo.Width = 2.40!
         Me.txtCompanyInfo.Height = 0.20!
+        Me.txtTitle.Name = "txtTitle"
+        Me.txtTitle.Left = 2.50!
+        Me.txtTitle.Top = 1.25!
+        Me.txtTitle.Width = 2.40!
+        Me.txtTitle.Height = 0.20!
         '
         'PageFooterSection
         '

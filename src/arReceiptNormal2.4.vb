@@ -12,7 +12,7 @@ Partial Public Class arReceiptNormal2
         ' InStr tests whether the group name appears inside the Warlock name, so an exact match or
         ' any shorter name contained in it qualifies. A Company value other than 0 or 1 leaves the
         ' title unchanged.
-        If InStr(Common.gEnumGroupOfComapny.Warlock.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
+        If InStr(Common.EnumGroupOfComapny.Warlock.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
             Select Case Common.gObjClass.Company
                 Case 0
                     txTitle.Text = Support.LocRM.GetString("InvoiceReportTitleMock")
@@ -38,7 +38,7 @@ Partial Public Class arReceiptNormal2
                 lblCopy.Visible = False
             End If
         End If
-        If Common.gEnumGroupOfComapny.Warlock.ToString.Contains(compName) Then
+        If Common.EnumGroupOfComapny.Warlock.ToString.Contains(compName) Then
             ' The rate is split evenly, so an mTaxRate of 18 shows 9 for SGST and 9 for CGST.
             lblTax1.Text = Support.LocRM.GetString("InvoicePrintSGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mTaxRate / 2)
             lblTax2.Text = Support.LocRM.GetString("InvoicePrintCGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mTaxRate / 2)
@@ -58,7 +58,7 @@ Partial Public Class arReceiptNormal2
         txSupplierAddressLine2.Text = Support.ReportContext.ActiveDocument.Current.mSupplierAddress2
         txSupplierAddressLine3.Text = Support.ReportContext.ActiveDocument.Current.mSupplierCityState & " " & Support.ReportContext.ActiveDocument.Current.mSupplierZip
 
-        If gObjClass.Company = 0 Then
+        If Common.gObjClass.Company = 0 Then
             txGSTNo.Text = Support.ReportContext.ActiveDocument.Current.mSupplierGSTNo
         Else
             txGSTNo.Visible = False
@@ -68,7 +68,7 @@ Partial Public Class arReceiptNormal2
         ' Positions are in inches, the ActiveReports unit.
         lnDetails.X2 = 7.6875
         lnDTD.X2 = 7.6875
-        txFooter.X = 4.375
+        txFooter.Left = 4.375
 
         ' pbMireRo is hidden for every group. Only the Gucci, Vesace and Bally layout moves the
         ' VIN, way bill and bilty fields; other groups go back to SetLeftDefault.
@@ -79,21 +79,21 @@ Partial Public Class arReceiptNormal2
                   Common.EnumGroupOfComapny.Bally
                 pbMireRo.Visible = False
 
-                tbxVINValues.X = 3.56
-                lblVIN.X = 2.063
-                lblTitle.X = 0.688
+                tbxVINValues.Left = 3.56
+                lblVIN.Left = 2.063
+                lblTitle.Left = 0.688
 
-                tbxWayBillNoValue.X = 3.63
+                tbxWayBillNoValue.Left = 3.63
 
-                lblWayBill.X = 4.31
+                lblWayBill.Left = 4.31
 
-                tbxBiltyDate.X = 4.25
+                tbxBiltyDate.Left = 4.25
 
-                lblBiltyDate.X = 3.313
+                lblBiltyDate.Left = 3.313
 
-                tbxBiltyNoValue.X = 0.813
+                tbxBiltyNoValue.Left = 0.813
 
-                lblBiltyNo.X = 0.125
+                lblBiltyNo.Left = 0.125
 
             Case Else
                 pbMireRo.Visible = False
@@ -109,7 +109,7 @@ Partial Public Class arReceiptNormal2
             ' Within Company 0 the group test picks the rate field: outside this group an
             ' intra-state sale halves mIGSTtax, inside it mSGSTtax is printed unhalved on both
             ' lines.
-            If (EnumCompanyGop.Warlock.ToString.IndexOf(Common.gObjClass.GroupEnumCompany.ToString) = -1) Then
+            If (Common.EnumGroupOfComapny.Warlock.ToString.IndexOf(Common.gObjClass.GroupEnumCompany.ToString) = -1) Then
 
                 ' Any difference between the two billing states prints a single IGST line at the
                 ' full rate and blanks the second pair of labels.
@@ -190,19 +190,19 @@ Partial Public Class arReceiptNormal2
             ' Both texts are passed with the cell's font and width so they are laid out for the
             ' space txItemName has.
             lblItemNameStr = CommonUI.GetDoubleLineString(txItemName.Font.Name, txItemName.Font.Size, _
-                                                                        txItemName.Size.Width, _
+                                                                        txItemName.Width, _
                                                                         Support.ReportContext.ActiveDocument.Current.mItemName, _
                                                                         Support.ReportContext.ActiveDocument.Current.m2ndItemName)
         ElseIf Support.ReportContext.ActiveDocument.Current.m2ndItemNameAvailable = False And Support.ReportContext.ActiveDocument.Current.mIsItemDescriptionExternalReport = True Then
             lblItemNameStr = CommonUI.GetDoubleLineString(txItemName.Font.Name, txItemName.Font.Size, _
-                                                                        txItemName.Size.Width, _
+                                                                        txItemName.Width, _
                                                                         Support.ReportContext.ActiveDocument.Current.mItemName, _
                                                                         Support.ReportContext.ActiveDocument.Current.mItemDescriptionExternalReport)
         ElseIf Support.ReportContext.ActiveDocument.Current.m2ndItemNameAvailable = True And Support.ReportContext.ActiveDocument.Current.mIsItemDescriptionExternalReport = True Then
             ' With both extras present, the second name and the external description share the
             ' second part, joined by ", ".
             lblItemNameStr = CommonUI.GetDoubleLineString(txItemName.Font.Name, txItemName.Font.Size, _
-                                                                        txItemName.Size.Width, _
+                                                                        txItemName.Width, _
                                                                         Support.ReportContext.ActiveDocument.Current.mItemName, _
                                                                         Support.ReportContext.ActiveDocument.Current.m2ndItemName & ", " & Support.ReportContext.ActiveDocument.Current.mItemDescriptionExternalReport)
         Else
@@ -266,7 +266,7 @@ Partial Public Class arReceiptNormal2
         txAmount.Text = Common.DecimalToString(Support.ReportContext.ActiveDocument.Current.mNetAmount)
         ' Customer and supplier GST numbers print only for Company 0 in the Torlenex and Callevan
         ' groups; everywhere else this hides txGSTNo again even if it was filled above.
-        If gObjClass.Company = 0 Then
+        If Common.gObjClass.Company = 0 Then
             If Common.gObjClass.GroupEnumCompany = Common.EnumGroupOfComapny.Torlenex Or Common.gObjClass.GroupEnumCompany = Common.EnumGroupOfComapny.Callevan Then
                 tbxCustomerGSTNo.Text = Support.ReportContext.ActiveDocument.Current.mCustomerGSTNo
                 txGSTNo.Text = Support.ReportContext.ActiveDocument.Current.mSupplierGSTNo
@@ -371,7 +371,7 @@ Partial Public Class arReceiptNormal2
         txTotalAmount.Text = Common.DecimalToString(Support.ReportContext.ActiveDocument.Current.mTotalAmount)
 
 
-        txAmtInWords.Text = CommonUI.AmountInWords(Support.ReportContext.ActiveDocument.Current.mInWord)
+        txAmtInWords.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(Support.ReportContext.ActiveDocument.Current.mInWord)))
 
         ' This compares the whole string, unlike the prefix test used for mPaymentDetails, so a
         ' type that only starts with the mixed-payment text skips this block.
@@ -476,13 +476,13 @@ Partial Public Class arReceiptNormal2
 
         ' Only for groups whose name appears inside OPG. In cash mode the cash amount is shown in
         ' words; in any other mode the cash labels are hidden.
-        If InStr(EnumGroupOfComapny_Common.OPG.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
+        If InStr(Common.EnumGroupOfComapny.OPG.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
             lblCash.Text = Support.LocRM.GetString("PayCurrency") + ":"
             Select Case Support.ReportContext.ActiveDocument.Current.mPaymentMode.ToUpper
                 Case Support.LocRM.GetString("Cash").ToUpper
                     lblCashPayment.Visible = True
                     lblCash.Visible = True
-                    lblCashPayment.Text = CommonUI.AmountInWords(Support.ReportContext.ActiveDocument.Current.mCashPayment)
+                    lblCashPayment.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(Support.ReportContext.ActiveDocument.Current.mCashPayment)))
                 Case Support.LocRM.GetString("Credit").ToUpper
                     lblCashPayment.Visible = False
                     lblCash.Visible = False
@@ -562,7 +562,7 @@ Partial Public Class arReceiptNormal2
         If Support.ReportContext.ActiveDocument.Current.mPaymentMode.ToUpper = ("Credit").ToUpper Then
             lblCreditInclusive.Visible = True
             ' The net amount is rounded by the invoice-amount rule before it is written in words.
-            lblCreditInclusive.Text = CommonUI.AmountInWords(Common.RoundOffDecimalNumbers(Support.ReportContext.ActiveDocument.Current.mNetAmount, Common.cOprTypeEnum.InvoiceAmount))
+            lblCreditInclusive.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(Common.RoundOffDecimalNumbers(Support.ReportContext.ActiveDocument.Current.mNetAmount, Common.cOprTypeEnum.InvoiceAmount))))
 
         Else
             lblCreditInclusive.Visible = False
@@ -580,10 +580,10 @@ Partial Public Class arReceiptNormal2
         txComapnyname.Top = 6.75 + (2 * (0.1875))
 
         ' 5.0 + 15 / 100 = 5.15 inches.
-        txAddInfo.X = 5.0 + 15 / 100
-        txNumber.X = 5.0 + 15 / 100
-        txAmount.X = 5.0 + 15 / 100
-        txDate.X = 5.0 + 15 / 100
+        txAddInfo.Left = 5.0 + 15 / 100
+        txNumber.Left = 5.0 + 15 / 100
+        txAmount.Left = 5.0 + 15 / 100
+        txDate.Left = 5.0 + 15 / 100
 
         txText.Top = lnFooter.Y1 + (0.08 * 3)
         txComapnyname.Top = lnFooter.Y1 + (0.08 * 3)
@@ -597,8 +597,8 @@ Partial Public Class arReceiptNormal2
 
         txInWordLine1.Text = CommonUI.TextChunks(txInWordLine1.Font.Name,
                                                  Common.CommonConvertByResource(txInWordLine1.Font.Size),
-                                                 Common.CommonConvertByResource(txInWordLine1.Size.Width),
-                                                 CommonUI.AmountInWords(Support.ReportContext.ActiveDocument.Current.mInWord),
+                                                 Common.CommonConvertByResource(txInWordLine1.Width),
+                                                 Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(Support.ReportContext.ActiveDocument.Current.mInWord))),
                                                  24 * 2,
                                                  40 * 2,
                                                  False)
@@ -607,6 +607,21 @@ Partial Public Class arReceiptNormal2
         ' box had before this line.
         txInWordLine1.Width = 6.124
 
+    End Sub
+
+    ''' <summary>
+    ''' Puts the title and the VIN, way bill and bilty fields back at their layout positions.
+    ''' </summary>
+    Private Sub SetLeftDefault()
+        lblTitle.Left = 2.5
+        lblVIN.Left = 0
+        tbxVINValues.Left = 2.5
+        lblWayBill.Left = 5.0
+        tbxWayBillNoValue.Left = 0
+        lblBiltyDate.Left = 2.5
+        tbxBiltyDate.Left = 5.0
+        lblBiltyNo.Left = 0
+        tbxBiltyNoValue.Left = 2.5
     End Sub
 
 End Class

@@ -130,6 +130,24 @@ Partial Public Class arReceiptNormal2
     Friend WithEvents lnDetails As DataDynamics.ActiveReports.Line
     Friend WithEvents lnDTD As DataDynamics.ActiveReports.Line
     Friend WithEvents txFooter As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txTitle As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblTitle As DataDynamics.ActiveReports.Label
+    Friend WithEvents pbMireRo As DataDynamics.ActiveReports.Picture
+    Friend WithEvents lblVIN As DataDynamics.ActiveReports.Label
+    Friend WithEvents tbxVINValues As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblWayBill As DataDynamics.ActiveReports.Label
+    Friend WithEvents tbxWayBillNoValue As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblBiltyDate As DataDynamics.ActiveReports.Label
+    Friend WithEvents tbxBiltyDate As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblBiltyNo As DataDynamics.ActiveReports.Label
+    Friend WithEvents tbxBiltyNoValue As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblPaymentTerm As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblMixCash As DataDynamics.ActiveReports.Label
+    Friend WithEvents tbxCashPayment As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblMixCheque As DataDynamics.ActiveReports.Label
+    Friend WithEvents tbxcheque As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents tbxAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents tblInvoiceDetails As DataDynamics.ActiveReports.Table
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -196,6 +214,24 @@ Partial Public Class arReceiptNormal2
         Me.lnDetails = New DataDynamics.ActiveReports.Line()
         Me.lnDTD = New DataDynamics.ActiveReports.Line()
         Me.txFooter = New DataDynamics.ActiveReports.TextBox()
+        Me.txTitle = New DataDynamics.ActiveReports.TextBox()
+        Me.lblTitle = New DataDynamics.ActiveReports.Label()
+        Me.pbMireRo = New DataDynamics.ActiveReports.Picture()
+        Me.lblVIN = New DataDynamics.ActiveReports.Label()
+        Me.tbxVINValues = New DataDynamics.ActiveReports.TextBox()
+        Me.lblWayBill = New DataDynamics.ActiveReports.Label()
+        Me.tbxWayBillNoValue = New DataDynamics.ActiveReports.TextBox()
+        Me.lblBiltyDate = New DataDynamics.ActiveReports.Label()
+        Me.tbxBiltyDate = New DataDynamics.ActiveReports.TextBox()
+        Me.lblBiltyNo = New DataDynamics.ActiveReports.Label()
+        Me.tbxBiltyNoValue = New DataDynamics.ActiveReports.TextBox()
+        Me.lblPaymentTerm = New DataDynamics.ActiveReports.Label()
+        Me.lblMixCash = New DataDynamics.ActiveReports.Label()
+        Me.tbxCashPayment = New DataDynamics.ActiveReports.TextBox()
+        Me.lblMixCheque = New DataDynamics.ActiveReports.Label()
+        Me.tbxcheque = New DataDynamics.ActiveReports.TextBox()
+        Me.tbxAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.tblInvoiceDetails = New DataDynamics.ActiveReports.Table()
         Me.txtLineNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtDescription = New DataDynamics.ActiveReports.TextBox()
         Me.txtQuantity = New DataDynamics.ActiveReports.TextBox()
@@ -206,8 +242,8 @@ Partial Public Class arReceiptNormal2
         '
         'PageHeaderSection
         '
-        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.LblHeaderInvoice, Me.TxtNetTotal, Me.TxtDetail01, Me.TxtDetail02, Me.TxtDetail03, Me.TxtDetail04, Me.TxtDetail05, Me.TxtDetail06, Me.TxtDetail07, Me.TxtDetail08, Me.TxtDetail09, Me.TxtDetail10, Me.TxtDetail11, Me.TxtDetail12, Me.TxtDetail13, Me.TxtDetail14, Me.TxtDetail15, Me.TxtDetail16, Me.TxtDetail17, Me.TxtDetail18, Me.TxtDetail19, Me.lblRuppeReceipt, Me.lblTax1, Me.lblTax1M, Me.lblTax2, Me.lblTax2M, Me.txItemName, Me.tbxPONo, Me.tbxCustomerName, Me.txCustomerAddressLine1, Me.txCustomerAddressLine2, Me.txNumber, Me.txDate, Me.txAmount, Me.tbxCustomerGSTNo, Me.txGSTNo, Me.lblcustomerGstNo, Me.lblGstNo, Me.lblCopy, Me.txTotalAmount, Me.txAmtInWords, Me.lblCash, Me.lblCashPayment, Me.lblCheque, Me.lblChequeno, Me.lblCredit, Me.lblCreditAmount, Me.txSupplierName, Me.txSupplierAddressLine1, Me.txSupplierAddressLine2, Me.lblCreditInclusive, Me.lnFooter, Me.txText, Me.txComapnyname, Me.txAddInfo, Me.txSupplierAddressLine3, Me.txInWordLine1, Me.lnDetails, Me.lnDTD, Me.txFooter})
-        Me.PageHeaderSection.Height = 5.00!
+        Me.PageHeaderSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.LblHeaderInvoice, Me.TxtNetTotal, Me.TxtDetail01, Me.TxtDetail02, Me.TxtDetail03, Me.TxtDetail04, Me.TxtDetail05, Me.TxtDetail06, Me.TxtDetail07, Me.TxtDetail08, Me.TxtDetail09, Me.TxtDetail10, Me.TxtDetail11, Me.TxtDetail12, Me.TxtDetail13, Me.TxtDetail14, Me.TxtDetail15, Me.TxtDetail16, Me.TxtDetail17, Me.TxtDetail18, Me.TxtDetail19, Me.lblRuppeReceipt, Me.lblTax1, Me.lblTax1M, Me.lblTax2, Me.lblTax2M, Me.txItemName, Me.tbxPONo, Me.tbxCustomerName, Me.txCustomerAddressLine1, Me.txCustomerAddressLine2, Me.txNumber, Me.txDate, Me.txAmount, Me.tbxCustomerGSTNo, Me.txGSTNo, Me.lblcustomerGstNo, Me.lblGstNo, Me.lblCopy, Me.txTotalAmount, Me.txAmtInWords, Me.lblCash, Me.lblCashPayment, Me.lblCheque, Me.lblChequeno, Me.lblCredit, Me.lblCreditAmount, Me.txSupplierName, Me.txSupplierAddressLine1, Me.txSupplierAddressLine2, Me.lblCreditInclusive, Me.lnFooter, Me.txText, Me.txComapnyname, Me.txAddInfo, Me.txSupplierAddressLine3, Me.txInWordLine1, Me.lnDetails, Me.lnDTD, Me.txFooter, Me.txTitle, Me.lblTitle, Me.pbMireRo, Me.lblVIN, Me.tbxVINValues, Me.lblWayBill, Me.tbxWayBillNoValue, Me.lblBiltyDate, Me.tbxBiltyDate, Me.lblBiltyNo, Me.tbxBiltyNoValue, Me.lblPaymentTerm, Me.lblMixCash, Me.tbxCashPayment, Me.lblMixCheque, Me.tbxcheque, Me.tbxAmount, Me.tblInvoiceDetails})
+        Me.PageHeaderSection.Height = 7.75!
         Me.PageHeaderSection.Name = "PageHeaderSection"
         Me.LblHeaderInvoice.Name = "LblHeaderInvoice"
         Me.LblHeaderInvoice.Left = 0.00!
@@ -344,6 +380,7 @@ Partial Public Class arReceiptNormal2
         Me.txItemName.Top = 2.00!
         Me.txItemName.Width = 2.40!
         Me.txItemName.Height = 0.20!
+        Me.txItemName.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.tbxPONo.Name = "tbxPONo"
         Me.tbxPONo.Left = 0.00!
         Me.tbxPONo.Top = 2.25!
@@ -354,6 +391,7 @@ Partial Public Class arReceiptNormal2
         Me.tbxCustomerName.Top = 2.25!
         Me.tbxCustomerName.Width = 2.40!
         Me.tbxCustomerName.Height = 0.20!
+        Me.tbxCustomerName.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.txCustomerAddressLine1.Name = "txCustomerAddressLine1"
         Me.txCustomerAddressLine1.Left = 5.00!
         Me.txCustomerAddressLine1.Top = 2.25!
@@ -494,6 +532,7 @@ Partial Public Class arReceiptNormal2
         Me.txInWordLine1.Top = 4.50!
         Me.txInWordLine1.Width = 2.40!
         Me.txInWordLine1.Height = 0.20!
+        Me.txInWordLine1.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.lnDetails.Name = "lnDetails"
         Me.lnDetails.X1 = 0.00!
         Me.lnDetails.X2 = 2.40!
@@ -509,6 +548,97 @@ Partial Public Class arReceiptNormal2
         Me.txFooter.Top = 4.75!
         Me.txFooter.Width = 2.40!
         Me.txFooter.Height = 0.20!
+        Me.txTitle.Name = "txTitle"
+        Me.txTitle.Left = 0.00!
+        Me.txTitle.Top = 5.00!
+        Me.txTitle.Width = 2.40!
+        Me.txTitle.Height = 0.20!
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Left = 2.50!
+        Me.lblTitle.Top = 5.00!
+        Me.lblTitle.Width = 2.40!
+        Me.lblTitle.Height = 0.20!
+        Me.pbMireRo.Name = "pbMireRo"
+        Me.pbMireRo.Left = 5.00!
+        Me.pbMireRo.Top = 5.00!
+        Me.pbMireRo.Width = 2.40!
+        Me.pbMireRo.Height = 0.20!
+        Me.lblVIN.Name = "lblVIN"
+        Me.lblVIN.Left = 0.00!
+        Me.lblVIN.Top = 5.25!
+        Me.lblVIN.Width = 2.40!
+        Me.lblVIN.Height = 0.20!
+        Me.tbxVINValues.Name = "tbxVINValues"
+        Me.tbxVINValues.Left = 2.50!
+        Me.tbxVINValues.Top = 5.25!
+        Me.tbxVINValues.Width = 2.40!
+        Me.tbxVINValues.Height = 0.20!
+        Me.lblWayBill.Name = "lblWayBill"
+        Me.lblWayBill.Left = 5.00!
+        Me.lblWayBill.Top = 5.25!
+        Me.lblWayBill.Width = 2.40!
+        Me.lblWayBill.Height = 0.20!
+        Me.tbxWayBillNoValue.Name = "tbxWayBillNoValue"
+        Me.tbxWayBillNoValue.Left = 0.00!
+        Me.tbxWayBillNoValue.Top = 5.50!
+        Me.tbxWayBillNoValue.Width = 2.40!
+        Me.tbxWayBillNoValue.Height = 0.20!
+        Me.lblBiltyDate.Name = "lblBiltyDate"
+        Me.lblBiltyDate.Left = 2.50!
+        Me.lblBiltyDate.Top = 5.50!
+        Me.lblBiltyDate.Width = 2.40!
+        Me.lblBiltyDate.Height = 0.20!
+        Me.tbxBiltyDate.Name = "tbxBiltyDate"
+        Me.tbxBiltyDate.Left = 5.00!
+        Me.tbxBiltyDate.Top = 5.50!
+        Me.tbxBiltyDate.Width = 2.40!
+        Me.tbxBiltyDate.Height = 0.20!
+        Me.lblBiltyNo.Name = "lblBiltyNo"
+        Me.lblBiltyNo.Left = 0.00!
+        Me.lblBiltyNo.Top = 5.75!
+        Me.lblBiltyNo.Width = 2.40!
+        Me.lblBiltyNo.Height = 0.20!
+        Me.tbxBiltyNoValue.Name = "tbxBiltyNoValue"
+        Me.tbxBiltyNoValue.Left = 2.50!
+        Me.tbxBiltyNoValue.Top = 5.75!
+        Me.tbxBiltyNoValue.Width = 2.40!
+        Me.tbxBiltyNoValue.Height = 0.20!
+        Me.lblPaymentTerm.Name = "lblPaymentTerm"
+        Me.lblPaymentTerm.Left = 5.00!
+        Me.lblPaymentTerm.Top = 5.75!
+        Me.lblPaymentTerm.Width = 2.40!
+        Me.lblPaymentTerm.Height = 0.20!
+        Me.lblMixCash.Name = "lblMixCash"
+        Me.lblMixCash.Left = 0.00!
+        Me.lblMixCash.Top = 6.00!
+        Me.lblMixCash.Width = 2.40!
+        Me.lblMixCash.Height = 0.20!
+        Me.tbxCashPayment.Name = "tbxCashPayment"
+        Me.tbxCashPayment.Left = 2.50!
+        Me.tbxCashPayment.Top = 6.00!
+        Me.tbxCashPayment.Width = 2.40!
+        Me.tbxCashPayment.Height = 0.20!
+        Me.lblMixCheque.Name = "lblMixCheque"
+        Me.lblMixCheque.Left = 5.00!
+        Me.lblMixCheque.Top = 6.00!
+        Me.lblMixCheque.Width = 2.40!
+        Me.lblMixCheque.Height = 0.20!
+        Me.tbxcheque.Name = "tbxcheque"
+        Me.tbxcheque.Left = 0.00!
+        Me.tbxcheque.Top = 6.25!
+        Me.tbxcheque.Width = 2.40!
+        Me.tbxcheque.Height = 0.20!
+        Me.tbxAmount.Name = "tbxAmount"
+        Me.tbxAmount.Left = 2.50!
+        Me.tbxAmount.Top = 6.25!
+        Me.tbxAmount.Width = 2.40!
+        Me.tbxAmount.Height = 0.20!
+        Me.tblInvoiceDetails.Name = "tblInvoiceDetails"
+        Me.tblInvoiceDetails.Left = 0.00!
+        Me.tblInvoiceDetails.Top = 6.50!
+        Me.tblInvoiceDetails.Width = 7.40!
+        Me.tblInvoiceDetails.Height = 0.60!
+        Me.tblInvoiceDetails.ColumnCount = 7
         '
         'DetailSection
         '

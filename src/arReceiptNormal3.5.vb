@@ -23,13 +23,13 @@ Partial Public Class arReceiptNormal3
                     TextSetter.Invoke(txtHeaderTitle, StringTable2.GetString(327282))
             End Select
         Else
-            ' Both types take the same text from txtDocumentTitle, so here the type only
+            ' Both types take the same text from _headerBillOneTextBox, so here the type only
             ' decides whether the title is set at all.
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
                 Case 0
-                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 1
-                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
+                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
             End Select
         End If
 

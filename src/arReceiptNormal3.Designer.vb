@@ -469,19 +469,26 @@ Partial Public Class arReceiptNormal3
         Me.PageFooterBand.Height = 0.25!
         Me.PageFooterBand.Name = "PageFooterBand"
         Me.txtPaymentInfo = New DataDynamics.ActiveReports.TextBox()
+        Me.txtHeaderTitle = New DataDynamics.ActiveReports.TextBox()
         '
         'PageHeaderBand: the controls that the code fills
         '
-        Me.PageHeaderBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtPaymentInfo})
+        Me.PageHeaderBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtPaymentInfo, Me.txtHeaderTitle})
         Me.PageHeaderBand.Height = 4.25!
         Me.txtPaymentInfo.Name = "txtPaymentInfo"
         Me.txtPaymentInfo.Left = 0.00!
         Me.txtPaymentInfo.Top = 4.00!
         Me.txtPaymentInfo.Width = 2.40!
         Me.txtPaymentInfo.Height = 0.20!
+        Me.txtHeaderTitle.Name = "txtHeaderTitle"
+        Me.txtHeaderTitle.Left = 2.50!
+        Me.txtHeaderTitle.Top = 4.00!
+        Me.txtHeaderTitle.Width = 2.40!
+        Me.txtHeaderTitle.Height = 0.20!
         Me.Sections.Add(Me.PageHeaderBand)
         Me.Sections.Add(Me.DetailBand)
         Me.Sections.Add(Me.PageFooterBand)
     End Sub
     Friend WithEvents txtPaymentInfo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtHeaderTitle As DataDynamics.ActiveReports.TextBox
 End Class

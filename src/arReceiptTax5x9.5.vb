@@ -57,7 +57,7 @@ Partial Public Class arReceiptTax5x9
         Else
             ' This table subtracts its own base (237224), not the one used above. Cases 0, 1,
             ' 2 and 5 show the same fixed strings as the first table. Cases 3, 4, 6, 7 and 8
-            ' take the heading from the invoice screen's txtTitle instead.
+            ' take the heading from the invoice screen's _headerBillOneTextBox instead.
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(237224)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
@@ -71,22 +71,22 @@ Partial Public Class arReceiptTax5x9
                 Case 3
                     ' The title text box is read at print time, so whatever is typed on the
                     ' invoice screen at that moment is what gets printed.
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237252), CType(ConstantTable.ReadInt32(237256), FontStyle)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237260), CType(ConstantTable.ReadInt32(237264), FontStyle)))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237268), CType(ConstantTable.ReadInt32(237272), FontStyle)))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237276), CType(ConstantTable.ReadInt32(237280), FontStyle)))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237284), CType(ConstantTable.ReadInt32(237288), FontStyle)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237292), CType(ConstantTable.ReadInt32(237296), FontStyle)))
             End Select
         End If

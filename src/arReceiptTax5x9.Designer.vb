@@ -99,6 +99,7 @@ Partial Public Class arReceiptTax5x9
     Friend WithEvents txtChequeDate As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblReceiptDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblChequeDate As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblTitle As DataDynamics.ActiveReports.Label
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -116,6 +117,7 @@ Partial Public Class arReceiptTax5x9
         Me.txtChequeDate = New DataDynamics.ActiveReports.TextBox()
         Me.lblReceiptDate = New DataDynamics.ActiveReports.Label()
         Me.lblChequeDate = New DataDynamics.ActiveReports.Label()
+        Me.lblTitle = New DataDynamics.ActiveReports.Label()
         Me.txtItemNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtDescription = New DataDynamics.ActiveReports.TextBox()
         Me.txtQuantity = New DataDynamics.ActiveReports.TextBox()
@@ -142,7 +144,7 @@ Partial Public Class arReceiptTax5x9
         '
         'HeaderBand
         '
-        Me.HeaderBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtCompanyName, Me.txtDetails, Me.txtCompanyInfo, Me.txtTaxNo, Me.txtReceiptNo, Me.txtAmountInWords, Me.txtPaymentDetails, Me.txtReceiptDate, Me.txtChequeDate, Me.lblReceiptDate, Me.lblChequeDate})
+        Me.HeaderBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtCompanyName, Me.txtDetails, Me.txtCompanyInfo, Me.txtTaxNo, Me.txtReceiptNo, Me.txtAmountInWords, Me.txtPaymentDetails, Me.txtReceiptDate, Me.txtChequeDate, Me.lblReceiptDate, Me.lblChequeDate, Me.lblTitle})
         Me.HeaderBand.Height = 1.00!
         Me.HeaderBand.Name = "HeaderBand"
         Me.txtCompanyName.Name = "txtCompanyName"
@@ -200,6 +202,11 @@ Partial Public Class arReceiptTax5x9
         Me.lblChequeDate.Top = 0.75!
         Me.lblChequeDate.Width = 2.40!
         Me.lblChequeDate.Height = 0.20!
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Left = 5.00!
+        Me.lblTitle.Top = 0.75!
+        Me.lblTitle.Width = 2.40!
+        Me.lblTitle.Height = 0.20!
         '
         'DetailBand
         '

@@ -66,25 +66,25 @@ Partial Public Class arReceiptTaxA5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(287197))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281092), ResourceReader.ReadInt32(281096)))
                 Case 3
-                    ' Cases 3, 4, 6, 7 and 8 take the title from txtTitle on the invoice
+                    ' Cases 3, 4, 6, 7 and 8 take the title from _headerBillOneTextBox on the invoice
                     ' screen. Only cases 0, 1, 2 and 5 share the fixed strings used by the tax
                     ' branch.
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281100), ResourceReader.ReadInt32(281104)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281108), ResourceReader.ReadInt32(281112)))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281116), ResourceReader.ReadInt32(281120)))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281124), ResourceReader.ReadInt32(281128)))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281132), ResourceReader.ReadInt32(281136)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281140), ResourceReader.ReadInt32(281144)))
             End Select
         End If

@@ -551,10 +551,11 @@ Partial Public Class arReceiptTaxA5
         Me.txtChequeNo = New DataDynamics.ActiveReports.TextBox()
         Me.lblBank = New DataDynamics.ActiveReports.Label()
         Me.lblChequeNo = New DataDynamics.ActiveReports.Label()
+        Me.lblTitle = New DataDynamics.ActiveReports.Label()
         '
         'PageHeader: the controls that the code fills
         '
-        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblReceiptTitle, Me.lblDetail1, Me.lblDetail2, Me.lblDetail3, Me.lblDetail4, Me.lblDetail5, Me.lblDetail6, Me.lblDetail7, Me.lblDetail8, Me.lblDetail9, Me.lblDetail10, Me.lblSignature, Me.lblStampCaption, Me.lblDateCaption, Me.lblCity, Me.lblPaymentCash, Me.lblPaymentCheque, Me.lblPaymentTransfer, Me.lblPaymentOther, Me.txtBank, Me.txtChequeNo, Me.lblBank, Me.lblChequeNo})
+        Me.PageHeader.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblReceiptTitle, Me.lblDetail1, Me.lblDetail2, Me.lblDetail3, Me.lblDetail4, Me.lblDetail5, Me.lblDetail6, Me.lblDetail7, Me.lblDetail8, Me.lblDetail9, Me.lblDetail10, Me.lblSignature, Me.lblStampCaption, Me.lblDateCaption, Me.lblCity, Me.lblPaymentCash, Me.lblPaymentCheque, Me.lblPaymentTransfer, Me.lblPaymentOther, Me.txtBank, Me.txtChequeNo, Me.lblBank, Me.lblChequeNo, Me.lblTitle})
         Me.PageHeader.Height = 6.25!
         Me.lblReceiptTitle.Name = "lblReceiptTitle"
         Me.lblReceiptTitle.Left = 0.00!
@@ -671,6 +672,11 @@ Partial Public Class arReceiptTaxA5
         Me.lblChequeNo.Top = 6.00!
         Me.lblChequeNo.Width = 2.40!
         Me.lblChequeNo.Height = 0.20!
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Left = 5.00!
+        Me.lblTitle.Top = 6.00!
+        Me.lblTitle.Width = 2.40!
+        Me.lblTitle.Height = 0.20!
         Me.Sections.Add(Me.PageHeader)
         Me.Sections.Add(Me.Detail)
         Me.Sections.Add(Me.PageFooter)
@@ -698,4 +704,5 @@ Partial Public Class arReceiptTaxA5
     Friend WithEvents txtChequeNo As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblBank As DataDynamics.ActiveReports.Label
     Friend WithEvents lblChequeNo As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblTitle As DataDynamics.ActiveReports.Label
 End Class

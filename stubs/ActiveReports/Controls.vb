@@ -95,6 +95,8 @@ Namespace DataDynamics.ActiveReports
         Public Property MultiLine As Boolean = True
         Public Property Font As Font
         Public Property VerticalAlignment As VerticalTextAlignment
+        Public Property CanGrow As Boolean
+        Public Property CanShrink As Boolean
 
         Friend Overrides Sub Draw(ByVal page As Page, ByVal x As Single, ByVal y As Single)
             page.Items.Add(TextStyle.Parse(Style, Font, VerticalAlignment).Item(Text, Bounds(x, y), MultiLine))
@@ -129,6 +131,111 @@ Namespace DataDynamics.ActiveReports
         Friend Overrides Sub Draw(ByVal page As Page, ByVal x As Single, ByVal y As Single)
             page.Items.Add(TextStyle.Parse("", Font, VerticalTextAlignment.Top).Item(Text, Bounds(x, y), True))
         End Sub
+    End Class
+
+    ''' <summary>
+    ''' A table of text cells, drawn row under row from its top: each row is RowHeight high and the
+    ''' width is shared equally among ColumnCount columns. Table(row, column) is a cell.
+    ''' </summary>
+    Public Class Table
+        Inherits ARControl
+
+        Private ReadOnly _rows As TableRowCollection
+
+        Public Sub New()
+            _rows = New TableRowCollection(Me)
+        End Sub
+
+        Public Property ColumnCount As Integer = 1
+        Public Property RowHeight As Single = 0.2F
+        Public Property Font As Font
+
+        Public ReadOnly Property Rows As TableRowCollection
+            Get
+                Return _rows
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal row As Integer, ByVal column As Integer) As TableCell
+            Get
+                Return _rows(row).Cells(column)
+            End Get
+        End Property
+
+        Friend Overrides Sub Draw(ByVal page As Page, ByVal x As Single, ByVal y As Single)
+            Dim w As Single = Width / Math.Max(1, ColumnCount)
+            For r As Integer = 0 To _rows.Count - 1
+                For c As Integer = 0 To _rows(r).Cells.Count - 1
+                    Dim cell As TableCell = _rows(r).Cells(c)
+                    Dim item As TextItem = TextStyle.Parse("", Font, VerticalTextAlignment.Top).Item(If(cell.Value Is Nothing, "", cell.Value.ToString()), New RectangleF(x + Left + c * w, y + Top + r * RowHeight, w, RowHeight), True)
+                    If cell.Style.Alignment = Alignment.Far Then item.Align = StringAlignment.Far
+                    page.Items.Add(item)
+                Next
+            Next
+        End Sub
+    End Class
+
+    Public Class TableRowCollection
+        Private ReadOnly _table As Table
+        Private ReadOnly _rows As New List(Of TableRow)
+
+        Friend Sub New(ByVal table As Table)
+            _table = table
+        End Sub
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _rows.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As TableRow
+            Get
+                Return _rows(index)
+            End Get
+        End Property
+
+        Public Sub Clear()
+            _rows.Clear()
+        End Sub
+
+        ' Adds a row of empty cells, one for each of the table's columns, and gives its index.
+        Public Function Add() As Integer
+            _rows.Add(New TableRow(_table.ColumnCount))
+            Return _rows.Count - 1
+        End Function
+    End Class
+
+    Public Class TableRow
+        Private ReadOnly _cells As New List(Of TableCell)
+
+        Friend Sub New(ByVal columns As Integer)
+            For i As Integer = 1 To columns
+                _cells.Add(New TableCell())
+            Next
+        End Sub
+
+        Public ReadOnly Property Cells As List(Of TableCell)
+            Get
+                Return _cells
+            End Get
+        End Property
+    End Class
+
+    Public Class TableCell
+        Private ReadOnly _style As New CellStyle()
+
+        Public Property Value As Object
+
+        Public ReadOnly Property Style As CellStyle
+            Get
+                Return _style
+            End Get
+        End Property
+    End Class
+
+    Public Class CellStyle
+        Public Property Alignment As Alignment
     End Class
 
     Public Class ReportInfo

@@ -40,6 +40,7 @@ Namespace DataDynamics.ActiveReports.Document
     End Enum
 
     Public Enum Alignment
+        Near
         Far
     End Enum
 
