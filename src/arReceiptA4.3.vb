@@ -12,7 +12,7 @@ Partial Public Class arReceiptA4
             .Orientation = CType(ResourceReader.ReadInt32(181720), DataDynamics.ActiveReports.Document.PageOrientation)
             ' Only case 2 also sets a custom width and height. A paper type outside 0 to 2 leaves
             ' PaperKind as it was.
-            Select Case CInt(My.Forms.frmInvoiceDetail._paperSizeComboBox.SelectedIndex)
+            Select Case CInt(ReportContext.ActiveDocument.InvoiceDetail._paperSizeComboBox.SelectedIndex)
                 Case 0
                     .PaperKind = CType(ResourceReader.ReadInt32(181724), PaperKind)
                 Case 1
@@ -58,12 +58,12 @@ Partial Public Class arReceiptA4
         txtDetail01.Text = ""
         txtUnit.Text = ""
         txtDetail02.Text = ""
-        lblReceiptTitle.Text = UCase(CStr(My.Forms.frmInvoiceDetail._headerInvoiceTextBox.Text))
+        lblReceiptTitle.Text = UCase(CStr(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox.Text))
     End Sub
 
     Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
         txtRowNumber.Text = _intState & StringTable2.GetString(3425)
-        With My.Forms.frmInvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceDetail
             If CBool(._showIdCheckBox.Checked) Then
                 txtDescription.Text = Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181744)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181748)).Value))
             Else
@@ -78,10 +78,10 @@ Partial Public Class arReceiptA4
             txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181776)).Value), StringTable2.GetString(9062))
             txtUnit.Text = Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181780)).Value))
         End With
-        If CBool(My.Forms.frmInvoiceDetail._chkPrintMoney.Checked) Then
-            With My.Forms.frmInvoiceDetail
+        If CBool(ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked) Then
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtUnitPrice.Text = Format(CDbl(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181784)).Value), StringTable2.GetString(9062))
-                If CBool(My.Forms.frmInvoiceDetail.rbTaxPercent.Checked) Then
+                If CBool(ReportContext.ActiveDocument.InvoiceDetail.rbTaxPercent.Checked) Then
                     txtTaxRate.Text = Format(CDbl(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181788)).Value), StringTable2.GetString(9062))
                 Else
                     ' The raw cell text is used here without CDbl, so a non-numeric tax value does
@@ -94,7 +94,7 @@ Partial Public Class arReceiptA4
             ' format string. Lines printed without prices are never added.
             _doubleState += CDbl(txtAmount.Text)
         Else
-            With My.Forms.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtUnitPrice.Text = CStr(.txtEmptyValue.Text)
                 txtTaxRate.Text = CStr(.txtEmptyValue.Text)
                 txtAmount.Text = CStr(.txtEmptyValue.Text)

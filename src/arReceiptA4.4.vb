@@ -15,7 +15,7 @@ Partial Public Class arReceiptA4
         ' narration fields are blanked. Check boxes, cheque details, logo and print dates keep
         ' their earlier values.
         If Me.txtReceiptId.Text = "" Then
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 Me.txtTotalAmount.Text = ""
                 Me.txtVatAmount.Text = ""
                 Me.txtBalance.Text = ""
@@ -30,7 +30,7 @@ Partial Public Class arReceiptA4
                 Me.txtNarration.Text = ""
             End With
         Else
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 If ._chkPrintMoney.Checked Then
                     Select Case ._taxTypeComboBox.SelectedIndex
                         Case 0
@@ -153,13 +153,13 @@ Partial Public Class arReceiptA4
                 ' The first print date needs both the company setting and the screen check box.
                 ' The second label below needs only the check box.
                 If RecordStore.Product.ShowPrintDate Then
-                    If frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
-                        Me.lblPrintDate.Text = Format(frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                    If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
+                        Me.lblPrintDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                         Me.lblPrintDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(181936))
                     End If
                 End If
-                If frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
-                    Me.lblPrintDate2.Text = Format(frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
+                    Me.lblPrintDate2.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                     Me.lblPrintDate2.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(181940))
                 End If
             End With
@@ -173,10 +173,10 @@ Partial Public Class arReceiptA4
         End If
         ' The title prefix depends on the receipt type. The receipt number is wrapped in the same
         ' closing text used for the VAT percent label.
-        If frmInvoiceDetail.cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(181956) Then
-            Me.lblReceiptTitle.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+        If ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(181956) Then
+            Me.lblReceiptTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         Else
-            Me.lblReceiptTitle.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.lblReceiptTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End If
         ' Falls back to the default footer when the company footer is empty.
         If (RecordStore.Product.FooterText = "") = False Then

@@ -12,7 +12,7 @@ Partial Public Class arReceiptA402
         ' The item number comes from _pageNumber, not from the row index.
         ProtectedSelfHolder040.Invoke(fldItemNo, DayHolder.Invoke(SelfHolder007.Invoke(_pageNumber), StringTable2.GetString(3425)))
 
-        With frmInvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceDetail
             If BoolConverter.Invoke(._showIdCheckBox) Then
                 ProtectedSelfHolder040.Invoke(fldItemDesc, InstanceHolder095.Invoke(SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189388))))), StringTable2.GetString(69588), SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189392)))))))
             Else
@@ -31,10 +31,10 @@ Partial Public Class arReceiptA402
             ProtectedSelfHolder040.Invoke(fldUnit, SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189424))))))
         End With
 
-        If BoolConverter.Invoke(frmInvoiceDetail._chkPrintMoney) Then
-            With frmInvoiceDetail
+        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney) Then
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ProtectedSelfHolder040.Invoke(fldPrice, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189428)))), StringTable2.GetString(9062)))
-                If BatchHolder2.Invoke(frmInvoiceDetail._vatIncludeCheckBox) Then
+                If BatchHolder2.Invoke(ReportContext.ActiveDocument.InvoiceDetail._vatIncludeCheckBox) Then
                     ProtectedSelfHolder040.Invoke(fldTax, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189432)))), StringTable2.GetString(9062)))
                 Else
                     ' This branch works the tax out from other cells of the row instead of reading
@@ -51,7 +51,7 @@ Partial Public Class arReceiptA402
         Else
             ' When prices are hidden, all three fields show txtEmptyValue and the running total is
             ' left unchanged.
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ProtectedSelfHolder040.Invoke(fldPrice, Holder045.Invoke(.txtEmptyValue))
                 ProtectedSelfHolder040.Invoke(fldTax, Holder045.Invoke(.txtEmptyValue))
                 ProtectedSelfHolder040.Invoke(fldAmount, Holder045.Invoke(.txtEmptyValue))

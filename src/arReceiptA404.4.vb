@@ -12,7 +12,7 @@ Partial Public Class arReceiptA404
     Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
         txtLineNo.Text = _detailRowIndex & Support.StringTable2.GetString(3425)
 
-        With My.Forms.frmInvoiceDetail
+        With Support.ReportContext.ActiveDocument.InvoiceDetail
             txtItemCode.Text = Trim(CStr(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197860)).Value))
             txtItemDescription.Text = Trim(CStr(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197864)).Value))
             txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197868)).Value), Support.StringTable2.GetString(9062))
@@ -27,8 +27,8 @@ Partial Public Class arReceiptA404
             End If
         End With
 
-        If My.Forms.frmInvoiceDetail._chkPrintMoney.Checked Then
-            With My.Forms.frmInvoiceDetail
+        If Support.ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 txtPrice.Text = Format(CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197896)).Value), Support.StringTable2.GetString(9062))
                 If .chkShowTax.Checked Then
                     txtTax.Text = Format(CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197900)).Value), Support.StringTable2.GetString(9062))
@@ -44,7 +44,7 @@ Partial Public Class arReceiptA404
             _runningTotal += CDbl(txtAmount.Text)
         Else
             ' When amounts are not printed, nothing is added to the running total.
-            With My.Forms.frmInvoiceDetail
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 txtPrice.Text = .txtEmptyValue.Text
                 txtTax.Text = .txtEmptyValue.Text
                 txtAmount.Text = .txtEmptyValue.Text

@@ -12,7 +12,7 @@ Partial Public Class arReceiptA406
         ' With no bill number, every amount, the remarks and the footer are cleared. The title and
         ' receipt numbers are still set after this block.
         If Me.txtBillNo.Text = "" Then
-            With My.Forms.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 Me.txtBillAmount.Text = ""
                 Me.txtPaidBefore.Text = ""
                 Me.txtBalance.Text = ""
@@ -27,7 +27,7 @@ Partial Public Class arReceiptA406
                 Me.txtRemarks.Text = ""
             End With
         Else
-            With My.Forms.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 If ._chkShowDetail.Checked Then
                     ' CDbl throws on empty or non-numeric text, so the form's amount boxes must
                     ' hold numbers when bill details are ticked.
@@ -105,22 +105,22 @@ Partial Public Class arReceiptA406
                 If RecordStore.Product.ShowDate Then
                     ' The date prints only when both the product setting and the form's checkbox
                     ' are on.
-                    If My.Forms.frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
-                        Me.lblDate.Text = Format(My.Forms.frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                    If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
+                        Me.lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
                         Me.lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(204668))
                     End If
                 End If
             End With
         End If
         Me.lblTitle.Text = "" & RecordStore.Product.ReceiptTitle
-        receiptType = My.Forms.frmInvoiceDetail.cmbInvoiceType.SelectedIndex
+        receiptType = ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
         ' The receipt type decides the prefix of the receipt number label.
         If receiptType = ResourceReader.ReadInt32(204672) Then
-            Me.lblReceiptNo.Text = StringTable2.GetString(323279) & My.Forms.frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.lblReceiptNo.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         Else
-            Me.lblReceiptNo.Text = StringTable2.GetString(295544) & My.Forms.frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.lblReceiptNo.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End If
         Me.txtFooter.Text = "" & Trim(RecordStore.Product.FooterText)
-        Me.lblStubReceiptNo.Text = StringTable2.GetString(326240) & My.Forms.frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+        Me.lblStubReceiptNo.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Public Class arReceiptA407
 
     Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         txtSerialNo.Text = CStr(_currentPage) & StringTable2.GetString(3425)
-        With frmInvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceDetail
             If ._showIdCheckBox.Checked Then
                 txtDescription.Text = CStr(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208104)).Value) & StringTable2.GetString(69588) & CStr(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208108)).Value)
             Else
@@ -19,10 +19,10 @@ Partial Public Class arReceiptA407
             txtUnits.Text = Format(CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208136)).Value), StringTable2.GetString(9062))
             txtUOM.Text = CStr(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208140)).Value)
         End With
-        If frmInvoiceDetail._chkPrintMoney.Checked Then
-            With frmInvoiceDetail
+        If ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtRate.Text = Format(CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208144)).Value), StringTable2.GetString(9062))
-                If frmInvoiceDetail.rbVatValue.Checked Then
+                If ReportContext.ActiveDocument.InvoiceDetail.rbVatValue.Checked Then
                     txtTax.Text = Format(CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208148)).Value), StringTable2.GetString(9062))
                 Else
                     ' Val gives zero for a cell that doesn't start with a number, so that line
@@ -38,7 +38,7 @@ Partial Public Class arReceiptA407
             _totalAmount += CDbl(txtExt.Text)
         Else
             ' With rates hidden, the running total is not added to.
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtRate.Text = .txtEmptyValue.Text
                 txtTax.Text = .txtEmptyValue.Text
                 txtExt.Text = .txtEmptyValue.Text

@@ -14,7 +14,7 @@ Partial Public Class arReceiptA407
     Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         If StrComp(txtNumeroRecibo.Text, "", If(ResourceReader.ReadInt32(208180) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208184) Then
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtSubtotal.Text = ""
                 txtDescuento.Text = ""
                 txtNeto.Text = ""
@@ -29,7 +29,7 @@ Partial Public Class arReceiptA407
                 txtConcepto.Text = ""
             End With
         Else
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 If ._chkPrintMoney.Checked Then
                     ' CDbl raises an error when a source field is empty or not a number, so every
                     ' amount field on the form must hold parseable text whenever values are shown.
@@ -134,8 +134,8 @@ Partial Public Class arReceiptA407
                     End If
                 End If
 
-                If frmInvoiceDetail._dateDueCheckBox.Checked Then
-                    lblFechaVencimiento.Text = Format(frmInvoiceDetail._dateDuePicker.Value, StringTable2.GetString(22572))
+                If ReportContext.ActiveDocument.InvoiceDetail._dateDueCheckBox.Checked Then
+                    lblFechaVencimiento.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateDuePicker.Value, StringTable2.GetString(22572))
                     lblFechaVencimiento.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(208324))
                 End If
             End With
@@ -146,11 +146,11 @@ Partial Public Class arReceiptA407
         ' Nothing into an empty string.
         lblEmpresa.Text = "" & RecordStore.Product.CompanyName
 
-        Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex
+        Select Case ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
             Case ResourceReader.ReadInt32(208328)
-                lblNumeroDocumento.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                lblNumeroDocumento.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
             Case Else
-                lblNumeroDocumento.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                lblNumeroDocumento.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
         End Select
 
         txtDireccionMatriz.Text = "" & Trim(RecordStore.Product.Address)

@@ -13,8 +13,8 @@ Partial Public Class arReceiptA409
         ' The checkbox is turned into 1 or 0 and compared with a stored integer, so only a
         ' stored 0 or 1 can ever match. Each branch subtracts its own stored offset from
         ' SelectedIndex. A result outside 0 to 8 leaves the caption as it was.
-        If If(frmInvoiceDetail._headerBillOneCheckBox.Checked, 1, 0) = ResourceReader.ReadInt32(215584) Then
-            Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex - ResourceReader.ReadInt32(215588)
+        If If(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox.Checked, 1, 0) = ResourceReader.ReadInt32(215584) Then
+            Select Case ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex - ResourceReader.ReadInt32(215588)
                 Case 0
                     LabelReceiptPayment.Text = StringTable2.GetString(325544)
                 Case 1
@@ -37,7 +37,7 @@ Partial Public Class arReceiptA409
         Else
             ' Cases 3, 4, 6, 7 and 8 use the trimmed account name typed on the form instead of
             ' a fixed caption.
-            Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex - ResourceReader.ReadInt32(215592)
+            Select Case ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex - ResourceReader.ReadInt32(215592)
                 Case 0
                     LabelReceiptPayment.Text = StringTable2.GetString(325544)
                 Case 1
@@ -45,38 +45,38 @@ Partial Public Class arReceiptA409
                 Case 2
                     LabelReceiptPayment.Text = StringTable2.GetString(325644)
                 Case 3
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                 Case 4
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                 Case 5
                     LabelReceiptPayment.Text = StringTable2.GetString(325741)
                 Case 6
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                 Case 7
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                 Case 8
-                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
             End Select
         End If
 
         ' Visibility is set only when the remark is empty. With a remark, the title keeps its
         ' current visibility.
-        If frmInvoiceDetail._remarkTextBox.Text = "" Then
+        If ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox.Text = "" Then
             LabelNoteTitle.Visible = ResourceReader.ReadInt32(215604) <> 0
         End If
 
         ' VB And does not short-circuit, so both sides are always evaluated. When neither
         ' branch matches, LabelReceiptFrom keeps its previous text. The test trims the field,
         ' but the untrimmed text is copied.
-        If _parityState = ResourceReader.ReadInt32(215608) And If(frmInvoiceDetail._customerNameTextBox.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215620) Then
-            LabelReceiptFrom.Text = frmInvoiceDetail._customerNameTextBox.Text
-        ElseIf If(_parityState = ResourceReader.ReadInt32(215624), 1, 0) = ResourceReader.ReadInt32(215628) And If(frmInvoiceDetail._customerFullNameTextBox.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215640) Then
-            LabelReceiptFrom.Text = frmInvoiceDetail._customerFullNameTextBox.Text
+        If _parityState = ResourceReader.ReadInt32(215608) And If(ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215620) Then
+            LabelReceiptFrom.Text = ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox.Text
+        ElseIf If(_parityState = ResourceReader.ReadInt32(215624), 1, 0) = ResourceReader.ReadInt32(215628) And If(ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215640) Then
+            LabelReceiptFrom.Text = ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox.Text
         End If
 
         '//============ Set Logo =============
         If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-            If frmInvoiceDetail._showLogoCheckBox.Checked Then
+            If ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox.Checked Then
                 ' Image.FromFile keeps the file locked while the image is alive. It also
                 ' throws if the file is not a readable image, so the existence check alone
                 ' does not guarantee success.
@@ -184,7 +184,7 @@ Partial Public Class arReceiptA409
         TextTaxId.Text = "" & RecordStore.Product.TaxNumber
 
         '//============ Set Document Detail =============
-        With frmInvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceDetail
             TextDocumentNo.Text = Trim(._invoiceIdTextBox.Text)
             ' The barcode uses the same trimmed document number as the text, so both show the
             ' same value.

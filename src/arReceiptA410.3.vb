@@ -9,7 +9,7 @@ Partial Public Class arReceiptA410
 
         txtNo.Text = _currentRow & Global.Support.StringTable2.GetString(3425)
 
-        With My.Forms.frmInvoiceDetail
+        With Support.ReportContext.ActiveDocument.InvoiceDetail
             If ._showIdCheckBox.Checked Then
                 txtName.Text = Trim(CStr(._dataGridView.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219604)).Value)) & Global.Support.StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219608)).Value))
             Else
@@ -27,11 +27,11 @@ Partial Public Class arReceiptA410
             txtUnit.Text = Trim(CStr(._dataGridView.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219640)).Value))
         End With
 
-        If My.Forms.frmInvoiceDetail._chkPrintMoney.Checked Then
-            With My.Forms.frmInvoiceDetail
+        If Support.ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 txtPrice.Text = Format(._dataGridView.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219644)).Value, Global.Support.StringTable2.GetString(9062))
 
-                If My.Forms.frmInvoiceDetail.rbVatValue.Checked Then
+                If Support.ReportContext.ActiveDocument.InvoiceDetail.rbVatValue.Checked Then
                     txtVat.Text = Format(._dataGridView.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219648)).Value, Global.Support.StringTable2.GetString(9062))
                 Else
                     txtVat.Text = CStr(._dataGridView.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219652)).Value & Global.Support.StringTable2.GetString(10647))
@@ -43,7 +43,7 @@ Partial Public Class arReceiptA410
             ' the raw cell value, and only while prices are shown.
             _amountTotal += CDbl(txtAmount.Text)
         Else
-            With My.Forms.frmInvoiceDetail
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 ' Controls are reused for every detail, so blanking them keeps an earlier row's
                 ' prices from showing.
                 txtPrice.Text = .txtEmptyValue.Text
