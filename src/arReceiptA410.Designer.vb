@@ -78,7 +78,7 @@ Partial Public Class arReceiptA410
     Friend WithEvents txtLineAmountPSTax As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents txtLineAmountProductTax As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents txtLineAmountRegister As DataDynamics.ActiveReports.TextBox
-    Friend WithEvents txtLineAmountSerialReferenceNumber As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountSerialReferenceNumber As DataDynamics.ActiveReports.Picture
     Friend WithEvents txtLineAmountServiceCodeLine1 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountServiceCodeLine2 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountTag As DataDynamics.ActiveReports.CheckBox
@@ -182,7 +182,7 @@ Partial Public Class arReceiptA410
         Me.txtLineAmountPSTax = New DataDynamics.ActiveReports.CheckBox()
         Me.txtLineAmountProductTax = New DataDynamics.ActiveReports.CheckBox()
         Me.txtLineAmountRegister = New DataDynamics.ActiveReports.TextBox()
-        Me.txtLineAmountSerialReferenceNumber = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountSerialReferenceNumber = New DataDynamics.ActiveReports.Picture()
         Me.txtLineAmountServiceCodeLine1 = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountServiceCodeLine2 = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountTag = New DataDynamics.ActiveReports.CheckBox()
