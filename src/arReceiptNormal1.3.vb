@@ -86,12 +86,12 @@ Partial Public Class arReceiptNormal1
                 ' _instanceCounter decides between the original text and the copy text. Each is
                 ' used only when its own form field passes the SlotHolder106 test. If neither
                 ' passes, txtCopyLabel keeps its previous text.
-                test = (_instanceCounter = ResourceReader.ReadInt32(228128)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtOriginalText)), "", ResourceReader.ReadInt32(228132) <> 0) = ResourceReader.ReadInt32(228136), 1, 0) = ResourceReader.ReadInt32(228140))
+                test = (_instanceCounter = ResourceReader.ReadInt32(228128)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(228132) <> 0) = ResourceReader.ReadInt32(228136), 1, 0) = ResourceReader.ReadInt32(228140))
                 If test Then
-                    TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtOriginalText))
+                    TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
                 Else
-                    test = (If(_instanceCounter = ResourceReader.ReadInt32(228144), 1, 0) = ResourceReader.ReadInt32(228148)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCopyText)), "", ResourceReader.ReadInt32(228152) <> 0) = ResourceReader.ReadInt32(228156), 1, 0) = ResourceReader.ReadInt32(228160))
-                    If test Then TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCopyText))
+                    test = (If(_instanceCounter = ResourceReader.ReadInt32(228144), 1, 0) = ResourceReader.ReadInt32(228148)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(228152) <> 0) = ResourceReader.ReadInt32(228156), 1, 0) = ResourceReader.ReadInt32(228160))
+                    If test Then TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
                 End If
             Case 1, 3
                 Holder009.Apply(txtCopyLabel, ResourceReader.ReadInt32(228164) <> 0)

@@ -100,6 +100,7 @@ Partial Public Class arReceiptNormal1
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
     Friend WithEvents txtCompanyInfo As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtTitle As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtCopyLabel As DataDynamics.ActiveReports.TextBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -146,6 +147,7 @@ Partial Public Class arReceiptNormal1
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
         Me.txtCompanyInfo = New DataDynamics.ActiveReports.TextBox()
         Me.txtTitle = New DataDynamics.ActiveReports.TextBox()
+        Me.txtCopyLabel = New DataDynamics.ActiveReports.TextBox()
         '
         'PageHeaderSection
         '
@@ -270,7 +272,7 @@ Partial Public Class arReceiptNormal1
         '
         'DetailSection
         '
-        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAddress, Me.txtCompanyName, Me.txtVatNumber, Me.txtInvoiceNumber, Me.txtCancelledNumber, Me.txtCustomerCode, Me.txtCustomerName, Me.txtCustomerStreet, Me.lblDeliveryAddress, Me.txtDeliveryAddress, Me.txtCustomerProfession, Me.txtCustomerLocation, Me.txtInvoiceDate, Me.lblInvoiceDate, Me.picLogo, Me.txtCompanyInfo, Me.txtTitle})
+        Me.DetailSection.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtAddress, Me.txtCompanyName, Me.txtVatNumber, Me.txtInvoiceNumber, Me.txtCancelledNumber, Me.txtCustomerCode, Me.txtCustomerName, Me.txtCustomerStreet, Me.lblDeliveryAddress, Me.txtDeliveryAddress, Me.txtCustomerProfession, Me.txtCustomerLocation, Me.txtInvoiceDate, Me.lblInvoiceDate, Me.picLogo, Me.txtCompanyInfo, Me.txtTitle, Me.txtCopyLabel})
         Me.DetailSection.Height = 1.50!
         Me.DetailSection.Name = "DetailSection"
         Me.txtAddress.Name = "txtAddress"
@@ -358,6 +360,11 @@ Partial Public Class arReceiptNormal1
         Me.txtTitle.Top = 1.25!
         Me.txtTitle.Width = 2.40!
         Me.txtTitle.Height = 0.20!
+        Me.txtCopyLabel.Name = "txtCopyLabel"
+        Me.txtCopyLabel.Left = 5.00!
+        Me.txtCopyLabel.Top = 1.25!
+        Me.txtCopyLabel.Width = 2.40!
+        Me.txtCopyLabel.Height = 0.20!
         '
         'PageFooterSection
         '

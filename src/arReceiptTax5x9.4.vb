@@ -74,8 +74,8 @@ Partial Public Class arReceiptTax5x9
                             Me.txtPaymentMode.Visible = ResourceReader.ReadInt32(237008) <> 0
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237012) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237016) <> 0
-                            Me.txtBankName.Text = .cboBank.Text
-                            Me.txtChequeNo.Text = .txtChequeNo.Text
+                            Me.txtBankName.Text = ._bankComboBox.Text
+                            Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237020) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237024) <> 0
                         Case 3
@@ -83,8 +83,8 @@ Partial Public Class arReceiptTax5x9
                             Me.txtPaymentMode.Visible = ResourceReader.ReadInt32(237032) <> 0
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237036) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237040) <> 0
-                            Me.txtBankName.Text = .cboBank.Text
-                            Me.txtChequeNo.Text = .txtChequeNo.Text
+                            Me.txtBankName.Text = ._bankComboBox.Text
+                            Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237044) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237048) <> 0
                         Case 4
@@ -92,8 +92,8 @@ Partial Public Class arReceiptTax5x9
                             Me.txtPaymentMode.Visible = ResourceReader.ReadInt32(237056) <> 0
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237060) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237064) <> 0
-                            Me.txtBankName.Text = .cboBank.Text
-                            Me.txtChequeNo.Text = .txtChequeNo.Text
+                            Me.txtBankName.Text = ._bankComboBox.Text
+                            Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237068) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237072) <> 0
                     End Select

@@ -94,6 +94,18 @@ Partial Public Class arReceiptTax5x9
     Friend WithEvents txtReceiptNo As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtAmountInWords As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtPaymentMode As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblPaymentMode As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblPaymentRef As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtPaymentRef As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblBankName As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtBankName As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblChequeNo As DataDynamics.ActiveReports.Label
+    Friend WithEvents txtChequeNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents lblFooter1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblFooter2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblFooter3 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblFooter4 As DataDynamics.ActiveReports.Label
+    Friend WithEvents lblFooter5 As DataDynamics.ActiveReports.Label
     Friend WithEvents txtPaymentDetails As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtReceiptDate As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtChequeDate As DataDynamics.ActiveReports.TextBox
@@ -141,6 +153,18 @@ Partial Public Class arReceiptTax5x9
         Me.txtPaid = New DataDynamics.ActiveReports.TextBox()
         Me.txtReference = New DataDynamics.ActiveReports.TextBox()
         Me.txtPaymentMode = New DataDynamics.ActiveReports.TextBox()
+        Me.lblPaymentMode = New DataDynamics.ActiveReports.Label()
+        Me.lblPaymentRef = New DataDynamics.ActiveReports.Label()
+        Me.txtPaymentRef = New DataDynamics.ActiveReports.TextBox()
+        Me.lblBankName = New DataDynamics.ActiveReports.Label()
+        Me.txtBankName = New DataDynamics.ActiveReports.TextBox()
+        Me.lblChequeNo = New DataDynamics.ActiveReports.Label()
+        Me.txtChequeNo = New DataDynamics.ActiveReports.TextBox()
+        Me.lblFooter1 = New DataDynamics.ActiveReports.Label()
+        Me.lblFooter2 = New DataDynamics.ActiveReports.Label()
+        Me.lblFooter3 = New DataDynamics.ActiveReports.Label()
+        Me.lblFooter4 = New DataDynamics.ActiveReports.Label()
+        Me.lblFooter5 = New DataDynamics.ActiveReports.Label()
         '
         'HeaderBand
         '
@@ -246,8 +270,8 @@ Partial Public Class arReceiptTax5x9
         '
         'FooterBand
         '
-        Me.FooterBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtInvoiceNo, Me.txtRemarks, Me.txtSubTotal, Me.lblDiscount, Me.txtTax, Me.txtTax2, Me.txtNetTotal, Me.txtTotal, Me.txtTotalInWords, Me.picLogo, Me.txtPreviousDue, Me.txtPreviousBalance, Me.lblCustomer, Me.txtPaid, Me.txtReference, Me.txtPaymentMode})
-        Me.FooterBand.Height = 1.50!
+        Me.FooterBand.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtInvoiceNo, Me.txtRemarks, Me.txtSubTotal, Me.lblDiscount, Me.txtTax, Me.txtTax2, Me.txtNetTotal, Me.txtTotal, Me.txtTotalInWords, Me.picLogo, Me.txtPreviousDue, Me.txtPreviousBalance, Me.lblCustomer, Me.txtPaid, Me.txtReference, Me.txtPaymentMode, Me.lblPaymentMode, Me.lblPaymentRef, Me.txtPaymentRef, Me.lblBankName, Me.txtBankName, Me.lblChequeNo, Me.txtChequeNo, Me.lblFooter1, Me.lblFooter2, Me.lblFooter3, Me.lblFooter4, Me.lblFooter5})
+        Me.FooterBand.Height = 2.50!
         Me.FooterBand.Name = "FooterBand"
         Me.txtDiscount.Name = "txtDiscount"
         Me.txtDiscount.Left = 0.00!
@@ -334,6 +358,66 @@ Partial Public Class arReceiptTax5x9
         Me.txtPaymentMode.Top = 1.25!
         Me.txtPaymentMode.Width = 2.40!
         Me.txtPaymentMode.Height = 0.20!
+        Me.lblPaymentMode.Name = "lblPaymentMode"
+        Me.lblPaymentMode.Left = 5.00!
+        Me.lblPaymentMode.Top = 1.25!
+        Me.lblPaymentMode.Width = 2.40!
+        Me.lblPaymentMode.Height = 0.20!
+        Me.lblPaymentRef.Name = "lblPaymentRef"
+        Me.lblPaymentRef.Left = 0.00!
+        Me.lblPaymentRef.Top = 1.50!
+        Me.lblPaymentRef.Width = 2.40!
+        Me.lblPaymentRef.Height = 0.20!
+        Me.txtPaymentRef.Name = "txtPaymentRef"
+        Me.txtPaymentRef.Left = 2.50!
+        Me.txtPaymentRef.Top = 1.50!
+        Me.txtPaymentRef.Width = 2.40!
+        Me.txtPaymentRef.Height = 0.20!
+        Me.lblBankName.Name = "lblBankName"
+        Me.lblBankName.Left = 5.00!
+        Me.lblBankName.Top = 1.50!
+        Me.lblBankName.Width = 2.40!
+        Me.lblBankName.Height = 0.20!
+        Me.txtBankName.Name = "txtBankName"
+        Me.txtBankName.Left = 0.00!
+        Me.txtBankName.Top = 1.75!
+        Me.txtBankName.Width = 2.40!
+        Me.txtBankName.Height = 0.20!
+        Me.lblChequeNo.Name = "lblChequeNo"
+        Me.lblChequeNo.Left = 2.50!
+        Me.lblChequeNo.Top = 1.75!
+        Me.lblChequeNo.Width = 2.40!
+        Me.lblChequeNo.Height = 0.20!
+        Me.txtChequeNo.Name = "txtChequeNo"
+        Me.txtChequeNo.Left = 5.00!
+        Me.txtChequeNo.Top = 1.75!
+        Me.txtChequeNo.Width = 2.40!
+        Me.txtChequeNo.Height = 0.20!
+        Me.lblFooter1.Name = "lblFooter1"
+        Me.lblFooter1.Left = 0.00!
+        Me.lblFooter1.Top = 2.00!
+        Me.lblFooter1.Width = 2.40!
+        Me.lblFooter1.Height = 0.20!
+        Me.lblFooter2.Name = "lblFooter2"
+        Me.lblFooter2.Left = 2.50!
+        Me.lblFooter2.Top = 2.00!
+        Me.lblFooter2.Width = 2.40!
+        Me.lblFooter2.Height = 0.20!
+        Me.lblFooter3.Name = "lblFooter3"
+        Me.lblFooter3.Left = 5.00!
+        Me.lblFooter3.Top = 2.00!
+        Me.lblFooter3.Width = 2.40!
+        Me.lblFooter3.Height = 0.20!
+        Me.lblFooter4.Name = "lblFooter4"
+        Me.lblFooter4.Left = 0.00!
+        Me.lblFooter4.Top = 2.25!
+        Me.lblFooter4.Width = 2.40!
+        Me.lblFooter4.Height = 0.20!
+        Me.lblFooter5.Name = "lblFooter5"
+        Me.lblFooter5.Left = 2.50!
+        Me.lblFooter5.Top = 2.25!
+        Me.lblFooter5.Width = 2.40!
+        Me.lblFooter5.Height = 0.20!
         Me.Sections.Add(Me.HeaderBand)
         Me.Sections.Add(Me.DetailBand)
         Me.Sections.Add(Me.FooterBand)
