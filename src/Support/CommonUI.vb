@@ -46,8 +46,8 @@ Friend NotInheritable Class CommonUI
     Private Shared Function FitCount(ByVal text As String, ByVal f As Font, ByVal width As Single, ByVal maxChars As Integer) As Integer
         Dim count As Integer = Math.Max(1, Math.Min(text.Length, maxChars))
         Using bmp As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(bmp)
-            g.PageUnit = GraphicsUnit.Inch
-            Do While count > 1 AndAlso g.MeasureString(text.Substring(0, count), f).Width > width
+            ' Measured in pixels, then turned into inches by the surface's resolution.
+            Do While count > 1 AndAlso g.MeasureString(text.Substring(0, count), f).Width / g.DpiX > width
                 count -= 1
             Loop
         End Using
