@@ -67,25 +67,25 @@ Partial Public Class arReceiptA406
                     Me.txtVATInv1.Text = StringTable2.GetString(61924)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 2
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 3
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 4
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 5
                     Me.txtVATInv1.Text = StringTable2.GetString(325741)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 6
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 7
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 8
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
             End Select
         End If
@@ -144,10 +144,10 @@ Partial Public Class arReceiptA406
         End If
         ' The branch name is wrapped between two table strings after the company name.
         ' Otherwise the company name appears alone.
-        If (RecordStore.Product.BranchName = "") = (ResourceReader.ReadInt32(204812) <> 0) Then
+        If (RecordStore.Product.Branch = "") = (ResourceReader.ReadInt32(204812) <> 0) Then
             ' The leading empty string makes the result a String even when the first value is
             ' Nothing. The same pattern is used in the assignments below.
-            Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName) & StringTable2.GetString(344) & RecordStore.Product.BranchName & StringTable2.GetString(24774)
+            Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName) & StringTable2.GetString(344) & RecordStore.Product.Branch & StringTable2.GetString(24774)
         Else
             Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName)
         End If
@@ -186,13 +186,13 @@ Partial Public Class arReceiptA406
         If RecordStore.Product.IsBilingual = (ResourceReader.ReadInt32(205036) <> 0) Then
             ' The district value selects a different separator pattern between the address
             ' parts.
-            If SelfHolder042.Execute(RecordStore.Product.District) = StringTable2.GetString(109006) Then
-                Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69591) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
+            If SelfHolder042.Execute(RecordStore.Product.Area) = StringTable2.GetString(109006) Then
+                Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69591) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
             Else
-                Me.txtAddress.Text = "" & SelfHolder042.Execute(RecordStore.Product.Street) & StringTable2.GetString(69574) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69581) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
+                Me.txtAddress.Text = "" & SelfHolder042.Execute(RecordStore.Product.Street) & StringTable2.GetString(69574) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69581) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
             End If
         Else
-            Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
+            Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
         End If
 
         ' The phone and fax line is added only under this condition. Otherwise the address
@@ -200,7 +200,7 @@ Partial Public Class arReceiptA406
         If ((RecordStore.Product.Phone = "") = (ResourceReader.ReadInt32(205188) <> 0)) Or ((RecordStore.Product.Fax = "") = (ResourceReader.ReadInt32(205200) <> 0)) Then
             Me.txtAddress.Text = Me.txtAddress.Text & StringTable2.GetString(130359) & strDay1
         End If
-        Me.txtCompanyTaxCode.Text = "" & RecordStore.Product.TaxCode
+        Me.txtCompanyTaxCode.Text = "" & RecordStore.Product.TaxNumber
         ' Keeps the entry form in a local so the remaining reads stay short.
         frm = ReportContext.ActiveDocument.InvoiceDetail
         Me.txtInvoiceNo.Text = SelfHolder042.Execute(frm._invoiceIdTextBox.Text)
@@ -224,7 +224,7 @@ Partial Public Class arReceiptA406
             Me.txtCustomerAddress.Text = frm._addressTextBox.Text
         End If
         Me.txtBuyerTaxCode.Text = "" & frm._customerTaxIdTextBox.Text
-        Me.txtBuyerAccount.Text = "" & frm.txtAccountNo.Text
+        Me.txtBuyerAccount.Text = "" & frm.txtBankAccountNo.Text
         ' The due date goes through several conversions before it is formatted. The delivery
         ' date is formatted directly. Each uses a date format read from resources.
         Me.txtDueDate.Text = "" & InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm._dateDuePicker)))), CType(ResourceReader.ReadInt32(205220), DateFormat))

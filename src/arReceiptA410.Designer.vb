@@ -48,6 +48,7 @@ Partial Public Class arReceiptA410
     Friend WithEvents FieldBox32 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents FieldBox33 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents LblCodeBanque As DataDynamics.ActiveReports.Label
+    Friend WithEvents TextBox243 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents lblDueDate As DataDynamics.ActiveReports.Label
     Friend WithEvents lblReference As DataDynamics.ActiveReports.Label
     Friend WithEvents picLogo As DataDynamics.ActiveReports.Picture
@@ -68,11 +69,19 @@ Partial Public Class arReceiptA410
     Friend WithEvents txtInvoiceNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLine4Frt As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLine4ModT As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountAccount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountGPCS As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountGSTax As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents txtLineAmountLineAllowance As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountNumberOfDecimals As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountPSTax As DataDynamics.ActiveReports.CheckBox
+    Friend WithEvents txtLineAmountProductTax As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents txtLineAmountRegister As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountSerialReferenceNumber As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountServiceCodeLine1 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtLineAmountServiceCodeLine2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLineAmountTag As DataDynamics.ActiveReports.CheckBox
     Friend WithEvents txtLineAmountUnitOfMeasurement As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtName As DataDynamics.ActiveReports.TextBox
     Friend WithEvents txtNetAmount As DataDynamics.ActiveReports.TextBox
@@ -131,6 +140,7 @@ Partial Public Class arReceiptA410
         Me.FieldBox32 = New DataDynamics.ActiveReports.TextBox()
         Me.FieldBox33 = New DataDynamics.ActiveReports.TextBox()
         Me.LblCodeBanque = New DataDynamics.ActiveReports.Label()
+        Me.TextBox243 = New DataDynamics.ActiveReports.TextBox()
         Me.lblDueDate = New DataDynamics.ActiveReports.Label()
         Me.lblReference = New DataDynamics.ActiveReports.Label()
         Me.picLogo = New DataDynamics.ActiveReports.Picture()
@@ -163,11 +173,19 @@ Partial Public Class arReceiptA410
         Me.txtInvoiceNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtLine4Frt = New DataDynamics.ActiveReports.TextBox()
         Me.txtLine4ModT = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountAccount = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountGPCS = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountGSTax = New DataDynamics.ActiveReports.CheckBox()
+        Me.txtLineAmountLineAllowance = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountNumberOfDecimals = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountPSTax = New DataDynamics.ActiveReports.CheckBox()
+        Me.txtLineAmountProductTax = New DataDynamics.ActiveReports.CheckBox()
         Me.txtLineAmountRegister = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountSerialReferenceNumber = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountServiceCodeLine1 = New DataDynamics.ActiveReports.TextBox()
         Me.txtLineAmountServiceCodeLine2 = New DataDynamics.ActiveReports.TextBox()
+        Me.txtLineAmountTag = New DataDynamics.ActiveReports.CheckBox()
         Me.txtLineAmountUnitOfMeasurement = New DataDynamics.ActiveReports.TextBox()
         Me.txtNetAmount = New DataDynamics.ActiveReports.TextBox()
         Me.txtRate = New DataDynamics.ActiveReports.TextBox()
@@ -177,7 +195,7 @@ Partial Public Class arReceiptA410
         '
         'PageHeader1
         '
-        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.SpecialDiscountBox, Me.NetTotalBox, Me.txtAddress, Me.txtDate, Me.lblDate, Me.FieldBox01, Me.FieldBox02, Me.FieldBox03, Me.FieldBox04, Me.FieldBox05, Me.FieldBox06, Me.FieldBox07, Me.FieldBox08, Me.FieldBox09, Me.FieldBox10, Me.FieldBox11, Me.FieldBox12, Me.FieldBox13, Me.FieldBox14, Me.FieldBox15, Me.FieldBox16, Me.FieldBox17, Me.FieldBox18, Me.FieldBox19, Me.FieldBox20, Me.FieldBox21, Me.FieldBox22, Me.FieldBox23, Me.FieldBox24, Me.FieldBox25, Me.FieldBox26, Me.FieldBox27, Me.FieldBox28, Me.FieldBox29, Me.FieldBox30, Me.FieldBox31, Me.FieldBox32, Me.FieldBox33, Me.LblCodeBanque, Me.lblDueDate, Me.lblReference, Me.picLogo, Me.txtAddressDetail, Me.txtAmountInWords, Me.txtCity, Me.txtClient, Me.txtClientAddress, Me.txtClientCopy, Me.txtCompanyFooter, Me.txtCompanyInfo, Me.txtCompanyName, Me.txtDueDate, Me.txtNotes, Me.txtPhone, Me.txtReference, Me.txtVatNumber})
+        Me.PageHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.SpecialDiscountBox, Me.NetTotalBox, Me.txtAddress, Me.txtDate, Me.lblDate, Me.FieldBox01, Me.FieldBox02, Me.FieldBox03, Me.FieldBox04, Me.FieldBox05, Me.FieldBox06, Me.FieldBox07, Me.FieldBox08, Me.FieldBox09, Me.FieldBox10, Me.FieldBox11, Me.FieldBox12, Me.FieldBox13, Me.FieldBox14, Me.FieldBox15, Me.FieldBox16, Me.FieldBox17, Me.FieldBox18, Me.FieldBox19, Me.FieldBox20, Me.FieldBox21, Me.FieldBox22, Me.FieldBox23, Me.FieldBox24, Me.FieldBox25, Me.FieldBox26, Me.FieldBox27, Me.FieldBox28, Me.FieldBox29, Me.FieldBox30, Me.FieldBox31, Me.FieldBox32, Me.FieldBox33, Me.LblCodeBanque, Me.TextBox243, Me.lblDueDate, Me.lblReference, Me.picLogo, Me.txtAddressDetail, Me.txtAmountInWords, Me.txtCity, Me.txtClient, Me.txtClientAddress, Me.txtClientCopy, Me.txtCompanyFooter, Me.txtCompanyInfo, Me.txtCompanyName, Me.txtDueDate, Me.txtNotes, Me.txtPhone, Me.txtReference, Me.txtVatNumber})
         Me.PageHeader1.Height = 4.23!
         Me.PageHeader1.Name = "PageHeader1"
         Me.SpecialDiscountBox.Name = "SpecialDiscountBox"
@@ -375,88 +393,93 @@ Partial Public Class arReceiptA410
         Me.LblCodeBanque.Top = 2.64!
         Me.LblCodeBanque.Width = 2.40!
         Me.LblCodeBanque.Height = 0.2!
+        Me.TextBox243.Name = "TextBox243"
+        Me.TextBox243.Left = 0.00!
+        Me.TextBox243.Top = 2.86!
+        Me.TextBox243.Width = 2.40!
+        Me.TextBox243.Height = 0.2!
         Me.lblDueDate.Name = "lblDueDate"
-        Me.lblDueDate.Left = 0.00!
+        Me.lblDueDate.Left = 2.50!
         Me.lblDueDate.Top = 2.86!
         Me.lblDueDate.Width = 2.40!
         Me.lblDueDate.Height = 0.2!
         Me.lblReference.Name = "lblReference"
-        Me.lblReference.Left = 2.50!
+        Me.lblReference.Left = 5.00!
         Me.lblReference.Top = 2.86!
         Me.lblReference.Width = 2.40!
         Me.lblReference.Height = 0.2!
         Me.picLogo.Name = "picLogo"
-        Me.picLogo.Left = 5.00!
-        Me.picLogo.Top = 2.86!
+        Me.picLogo.Left = 0.00!
+        Me.picLogo.Top = 3.08!
         Me.picLogo.Width = 2.40!
         Me.picLogo.Height = 0.2!
         Me.txtAddressDetail.Name = "txtAddressDetail"
-        Me.txtAddressDetail.Left = 0.00!
+        Me.txtAddressDetail.Left = 2.50!
         Me.txtAddressDetail.Top = 3.08!
         Me.txtAddressDetail.Width = 2.40!
         Me.txtAddressDetail.Height = 0.2!
         Me.txtAmountInWords.Name = "txtAmountInWords"
-        Me.txtAmountInWords.Left = 2.50!
+        Me.txtAmountInWords.Left = 5.00!
         Me.txtAmountInWords.Top = 3.08!
         Me.txtAmountInWords.Width = 2.40!
         Me.txtAmountInWords.Height = 0.2!
         Me.txtCity.Name = "txtCity"
-        Me.txtCity.Left = 5.00!
-        Me.txtCity.Top = 3.08!
+        Me.txtCity.Left = 0.00!
+        Me.txtCity.Top = 3.30!
         Me.txtCity.Width = 2.40!
         Me.txtCity.Height = 0.2!
         Me.txtClient.Name = "txtClient"
-        Me.txtClient.Left = 0.00!
+        Me.txtClient.Left = 2.50!
         Me.txtClient.Top = 3.30!
         Me.txtClient.Width = 2.40!
         Me.txtClient.Height = 0.2!
         Me.txtClientAddress.Name = "txtClientAddress"
-        Me.txtClientAddress.Left = 2.50!
+        Me.txtClientAddress.Left = 5.00!
         Me.txtClientAddress.Top = 3.30!
         Me.txtClientAddress.Width = 2.40!
         Me.txtClientAddress.Height = 0.2!
         Me.txtClientCopy.Name = "txtClientCopy"
-        Me.txtClientCopy.Left = 5.00!
-        Me.txtClientCopy.Top = 3.30!
+        Me.txtClientCopy.Left = 0.00!
+        Me.txtClientCopy.Top = 3.52!
         Me.txtClientCopy.Width = 2.40!
         Me.txtClientCopy.Height = 0.2!
         Me.txtCompanyFooter.Name = "txtCompanyFooter"
-        Me.txtCompanyFooter.Left = 0.00!
+        Me.txtCompanyFooter.Left = 2.50!
         Me.txtCompanyFooter.Top = 3.52!
         Me.txtCompanyFooter.Width = 2.40!
         Me.txtCompanyFooter.Height = 0.2!
         Me.txtCompanyInfo.Name = "txtCompanyInfo"
-        Me.txtCompanyInfo.Left = 2.50!
+        Me.txtCompanyInfo.Left = 5.00!
         Me.txtCompanyInfo.Top = 3.52!
         Me.txtCompanyInfo.Width = 2.40!
         Me.txtCompanyInfo.Height = 0.2!
         Me.txtCompanyName.Name = "txtCompanyName"
-        Me.txtCompanyName.Left = 5.00!
-        Me.txtCompanyName.Top = 3.52!
+        Me.txtCompanyName.Left = 0.00!
+        Me.txtCompanyName.Top = 3.74!
         Me.txtCompanyName.Width = 2.40!
         Me.txtCompanyName.Height = 0.2!
         Me.txtDueDate.Name = "txtDueDate"
-        Me.txtDueDate.Left = 0.00!
+        Me.txtDueDate.Left = 2.50!
         Me.txtDueDate.Top = 3.74!
         Me.txtDueDate.Width = 2.40!
         Me.txtDueDate.Height = 0.2!
         Me.txtNotes.Name = "txtNotes"
-        Me.txtNotes.Left = 2.50!
+        Me.txtNotes.Left = 5.00!
         Me.txtNotes.Top = 3.74!
         Me.txtNotes.Width = 2.40!
         Me.txtNotes.Height = 0.2!
         Me.txtPhone.Name = "txtPhone"
-        Me.txtPhone.Left = 5.00!
-        Me.txtPhone.Top = 3.74!
+        Me.txtPhone.Left = 0.00!
+        Me.txtPhone.Top = 3.96!
         Me.txtPhone.Width = 2.40!
         Me.txtPhone.Height = 0.2!
         Me.txtReference.Name = "txtReference"
-        Me.txtReference.Left = 0.00!
+        Me.txtReference.Left = 2.50!
         Me.txtReference.Top = 3.96!
         Me.txtReference.Width = 2.40!
         Me.txtReference.Height = 0.2!
         Me.txtVatNumber.Name = "txtVatNumber"
-        Me.txtVatNumber.Left = 2.50!
+        Me.txtVatNumber.Left = 5.00!
         Me.txtVatNumber.Top = 3.96!
         Me.txtVatNumber.Width = 2.40!
         Me.txtVatNumber.Height = 0.2!
@@ -504,8 +527,8 @@ Partial Public Class arReceiptA410
         '
         'PageFooter1
         '
-        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtAmountDue, Me.txtAmountText, Me.txtFreight, Me.txtImportTariffNumberCode1, Me.txtInvoiceNumber, Me.txtLine4Frt, Me.txtLine4ModT, Me.txtLineAmountNumberOfDecimals, Me.txtLineAmountRegister, Me.txtLineAmountSerialReferenceNumber, Me.txtLineAmountServiceCodeLine1, Me.txtLineAmountServiceCodeLine2, Me.txtLineAmountUnitOfMeasurement, Me.txtNetAmount, Me.txtRate, Me.txtRemarks, Me.txtSubtotal, Me.txtTax})
-        Me.PageFooter1.Height = 1.59!
+        Me.PageFooter1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtDiscount, Me.txtAmountDue, Me.txtAmountText, Me.txtFreight, Me.txtImportTariffNumberCode1, Me.txtInvoiceNumber, Me.txtLine4Frt, Me.txtLine4ModT, Me.txtLineAmount, Me.txtLineAmountAccount, Me.txtLineAmountGPCS, Me.txtLineAmountGSTax, Me.txtLineAmountLineAllowance, Me.txtLineAmountNumberOfDecimals, Me.txtLineAmountPSTax, Me.txtLineAmountProductTax, Me.txtLineAmountRegister, Me.txtLineAmountSerialReferenceNumber, Me.txtLineAmountServiceCodeLine1, Me.txtLineAmountServiceCodeLine2, Me.txtLineAmountTag, Me.txtLineAmountUnitOfMeasurement, Me.txtNetAmount, Me.txtRate, Me.txtRemarks, Me.txtSubtotal, Me.txtTax})
+        Me.PageFooter1.Height = 2.03!
         Me.PageFooter1.Name = "PageFooter1"
         Me.txtDiscount.Name = "txtDiscount"
         Me.txtDiscount.Left = 0.00!
@@ -547,59 +570,99 @@ Partial Public Class arReceiptA410
         Me.txtLine4ModT.Top = 0.44!
         Me.txtLine4ModT.Width = 2.40!
         Me.txtLine4ModT.Height = 0.2!
+        Me.txtLineAmount.Name = "txtLineAmount"
+        Me.txtLineAmount.Left = 5.00!
+        Me.txtLineAmount.Top = 0.44!
+        Me.txtLineAmount.Width = 2.40!
+        Me.txtLineAmount.Height = 0.2!
+        Me.txtLineAmountAccount.Name = "txtLineAmountAccount"
+        Me.txtLineAmountAccount.Left = 0.00!
+        Me.txtLineAmountAccount.Top = 0.66!
+        Me.txtLineAmountAccount.Width = 2.40!
+        Me.txtLineAmountAccount.Height = 0.2!
+        Me.txtLineAmountGPCS.Name = "txtLineAmountGPCS"
+        Me.txtLineAmountGPCS.Left = 2.50!
+        Me.txtLineAmountGPCS.Top = 0.66!
+        Me.txtLineAmountGPCS.Width = 2.40!
+        Me.txtLineAmountGPCS.Height = 0.2!
+        Me.txtLineAmountGSTax.Name = "txtLineAmountGSTax"
+        Me.txtLineAmountGSTax.Left = 5.00!
+        Me.txtLineAmountGSTax.Top = 0.66!
+        Me.txtLineAmountGSTax.Width = 2.40!
+        Me.txtLineAmountGSTax.Height = 0.2!
+        Me.txtLineAmountLineAllowance.Name = "txtLineAmountLineAllowance"
+        Me.txtLineAmountLineAllowance.Left = 0.00!
+        Me.txtLineAmountLineAllowance.Top = 0.88!
+        Me.txtLineAmountLineAllowance.Width = 2.40!
+        Me.txtLineAmountLineAllowance.Height = 0.2!
         Me.txtLineAmountNumberOfDecimals.Name = "txtLineAmountNumberOfDecimals"
-        Me.txtLineAmountNumberOfDecimals.Left = 5.00!
-        Me.txtLineAmountNumberOfDecimals.Top = 0.44!
+        Me.txtLineAmountNumberOfDecimals.Left = 2.50!
+        Me.txtLineAmountNumberOfDecimals.Top = 0.88!
         Me.txtLineAmountNumberOfDecimals.Width = 2.40!
         Me.txtLineAmountNumberOfDecimals.Height = 0.2!
+        Me.txtLineAmountPSTax.Name = "txtLineAmountPSTax"
+        Me.txtLineAmountPSTax.Left = 5.00!
+        Me.txtLineAmountPSTax.Top = 0.88!
+        Me.txtLineAmountPSTax.Width = 2.40!
+        Me.txtLineAmountPSTax.Height = 0.2!
+        Me.txtLineAmountProductTax.Name = "txtLineAmountProductTax"
+        Me.txtLineAmountProductTax.Left = 0.00!
+        Me.txtLineAmountProductTax.Top = 1.10!
+        Me.txtLineAmountProductTax.Width = 2.40!
+        Me.txtLineAmountProductTax.Height = 0.2!
         Me.txtLineAmountRegister.Name = "txtLineAmountRegister"
-        Me.txtLineAmountRegister.Left = 0.00!
-        Me.txtLineAmountRegister.Top = 0.66!
+        Me.txtLineAmountRegister.Left = 2.50!
+        Me.txtLineAmountRegister.Top = 1.10!
         Me.txtLineAmountRegister.Width = 2.40!
         Me.txtLineAmountRegister.Height = 0.2!
         Me.txtLineAmountSerialReferenceNumber.Name = "txtLineAmountSerialReferenceNumber"
-        Me.txtLineAmountSerialReferenceNumber.Left = 2.50!
-        Me.txtLineAmountSerialReferenceNumber.Top = 0.66!
+        Me.txtLineAmountSerialReferenceNumber.Left = 5.00!
+        Me.txtLineAmountSerialReferenceNumber.Top = 1.10!
         Me.txtLineAmountSerialReferenceNumber.Width = 2.40!
         Me.txtLineAmountSerialReferenceNumber.Height = 0.2!
         Me.txtLineAmountServiceCodeLine1.Name = "txtLineAmountServiceCodeLine1"
-        Me.txtLineAmountServiceCodeLine1.Left = 5.00!
-        Me.txtLineAmountServiceCodeLine1.Top = 0.66!
+        Me.txtLineAmountServiceCodeLine1.Left = 0.00!
+        Me.txtLineAmountServiceCodeLine1.Top = 1.32!
         Me.txtLineAmountServiceCodeLine1.Width = 2.40!
         Me.txtLineAmountServiceCodeLine1.Height = 0.2!
         Me.txtLineAmountServiceCodeLine2.Name = "txtLineAmountServiceCodeLine2"
-        Me.txtLineAmountServiceCodeLine2.Left = 0.00!
-        Me.txtLineAmountServiceCodeLine2.Top = 0.88!
+        Me.txtLineAmountServiceCodeLine2.Left = 2.50!
+        Me.txtLineAmountServiceCodeLine2.Top = 1.32!
         Me.txtLineAmountServiceCodeLine2.Width = 2.40!
         Me.txtLineAmountServiceCodeLine2.Height = 0.2!
+        Me.txtLineAmountTag.Name = "txtLineAmountTag"
+        Me.txtLineAmountTag.Left = 5.00!
+        Me.txtLineAmountTag.Top = 1.32!
+        Me.txtLineAmountTag.Width = 2.40!
+        Me.txtLineAmountTag.Height = 0.2!
         Me.txtLineAmountUnitOfMeasurement.Name = "txtLineAmountUnitOfMeasurement"
-        Me.txtLineAmountUnitOfMeasurement.Left = 2.50!
-        Me.txtLineAmountUnitOfMeasurement.Top = 0.88!
+        Me.txtLineAmountUnitOfMeasurement.Left = 0.00!
+        Me.txtLineAmountUnitOfMeasurement.Top = 1.54!
         Me.txtLineAmountUnitOfMeasurement.Width = 2.40!
         Me.txtLineAmountUnitOfMeasurement.Height = 0.2!
         Me.txtNetAmount.Name = "txtNetAmount"
-        Me.txtNetAmount.Left = 5.00!
-        Me.txtNetAmount.Top = 0.88!
+        Me.txtNetAmount.Left = 2.50!
+        Me.txtNetAmount.Top = 1.54!
         Me.txtNetAmount.Width = 2.40!
         Me.txtNetAmount.Height = 0.2!
         Me.txtRate.Name = "txtRate"
-        Me.txtRate.Left = 0.00!
-        Me.txtRate.Top = 1.10!
+        Me.txtRate.Left = 5.00!
+        Me.txtRate.Top = 1.54!
         Me.txtRate.Width = 2.40!
         Me.txtRate.Height = 0.2!
         Me.txtRemarks.Name = "txtRemarks"
-        Me.txtRemarks.Left = 2.50!
-        Me.txtRemarks.Top = 1.10!
+        Me.txtRemarks.Left = 0.00!
+        Me.txtRemarks.Top = 1.76!
         Me.txtRemarks.Width = 2.40!
         Me.txtRemarks.Height = 0.2!
         Me.txtSubtotal.Name = "txtSubtotal"
-        Me.txtSubtotal.Left = 5.00!
-        Me.txtSubtotal.Top = 1.10!
+        Me.txtSubtotal.Left = 2.50!
+        Me.txtSubtotal.Top = 1.76!
         Me.txtSubtotal.Width = 2.40!
         Me.txtSubtotal.Height = 0.2!
         Me.txtTax.Name = "txtTax"
-        Me.txtTax.Left = 0.00!
-        Me.txtTax.Top = 1.32!
+        Me.txtTax.Left = 5.00!
+        Me.txtTax.Top = 1.76!
         Me.txtTax.Width = 2.40!
         Me.txtTax.Height = 0.2!
         Me.Sections.Add(Me.PageHeader1)

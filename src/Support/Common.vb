@@ -16,6 +16,23 @@ Friend NotInheritable Class Common
         If value Is Nothing OrElse IsDBNull(value) Then Return ""
         Return value.ToString()
     End Function
+    ''' The font whose family the windows' titles are drawn in.
+    ''' </summary>
+    Friend Shared ReadOnly FontNormal As Font = SystemFonts.DefaultFont
+
+    ''' <summary>
+    ''' The program's list of open windows.
+    ''' </summary>
+    Friend NotInheritable Class DrtDataBaseInfo
+        Friend Shared ReadOnly OpenWindows As New List(Of Form)
+
+        ''' <summary>
+        ''' A window that closes leaves the list, so the list holds no reference to it.
+        ''' </summary>
+        Friend Shared Sub checkform_inslist(ByVal window As Form)
+            OpenWindows.Remove(window)
+        End Sub
+    End Class
 
     ''' <summary>
     ''' The groups of companies that the program prints for; a layout or tax rule is chosen by group.

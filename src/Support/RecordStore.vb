@@ -53,6 +53,8 @@ Namespace Global.Support
             ''' <summary>The till shift and the store whose cash sales the cash list shows.</summary>
             Public CurrentShift As Integer
             Public StoreID As Integer
+            ''' <summary>The table whose invoice bills the bill list reads by date.</summary>
+            Public InvoiceTable As String
             ''' <summary>The barcode label settings read from the database before labels print.</summary>
             Public BarcodeSettings As String
             ''' <summary>The logo's file name, under the program's data folder.</summary>
@@ -75,38 +77,6 @@ Namespace Global.Support
             ''' lists them by date.</summary>
             Public BranchID As Long
             Public Setting As String
-            ''' <summary>The company's details that the printed quotations show, and which of them
-            ''' they show.</summary>
-            Public CompanyName As String
-            Public CompanyShortName As String
-            Public TradeName As String
-            Public DistinctiveTitle As String
-            Public Activity As String
-            Public Address1 As String
-            Public Address2 As String
-            Public Address3 As String
-            Public Address4 As String
-            Public Street As String
-            Public StreetNumber As String
-            Public City As String
-            Public State As String
-            Public PostalCode As String
-            Public Country As String
-            Public Phone As String
-            Public Phone2 As String
-            Public Fax As String
-            Public Email As String
-            Public Website As String
-            Public TaxId As String
-            Public HeaderText As String
-            Public TexteTampon As String
-            Public ShowLogo As Boolean
-            Public ShowDate As Boolean
-            Public AfficherTampon As Boolean
-            Public ShowFullAddress As Boolean
-            Public ShowHeaderText As Boolean
-            Public IsAbroad As Boolean
-            Public UseLocalLabels As Boolean
             ''' <summary>Whether the receipts print the customer's previous balance.</summary>
             Public ShowPreviousDue As Boolean
         End Structure
@@ -189,6 +159,12 @@ Namespace Global.Support
             Public Sequence As Byte
             Public Count As Integer
             Public IsDeleted As Boolean
+            ''' <summary>
+            ''' The company's bank, branch address, header, footer and note texts and order details that the
+            ''' A4 receipts print, with the switches that show each.
+            ''' </summary>
+            Public AddressLine2, AlternateAddress, Ward, DireccionSucursal, ShortName, BankName, JobNumber, PONumber, MiscComment, FinanceComment, CompanyNote, HeaderNote, TopNote, BottomNote, ReceiptTitle, ReceiptNoteAlt, AlternateNotes, ReceivedFrom, FooterNote2, FooterLine1, FooterLine2, DefaultFooterText, LegalNotice, SerialReference, ServiceCode, ModeTerms, FreightTerms, NumberOfDecimals As String
+            Public ShowTopNote, ShowBottomNote, ShowSubHeader, ShowRegNo, ShowBalance, ShowLabels, ShowServiceCode, UseSerialReference, IsBilingual As Boolean
             ''' <summary>The cash window's last position flags and its total calculation mode (0 to 3).</summary>
             Public LastPosition As Byte
             Public CalculationMode As Integer
@@ -229,9 +205,10 @@ Namespace Global.Support
             Public Mobile, CompanyNameEnglish, TradeName, Tagline, SignatureFile, LegalForm, LicenseNo, RegistrationNo, ContactLine As String
             Public UseLocalLabels, ShowSignature, ShowCaption, ShowPaymentDate, IsInternational As Boolean
             Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
-            ''' <summary>The footer note, slogan and validity date that the printed quotations show.</summary>
+            ''' <summary>The footer note, slogan, stamp text and validity date that the printed quotations show.</summary>
             Public FooterNote As String
             Public Slogan As String
+            Public StampText As String
             Public ShowSlogan As Boolean
             Public ShowValidityDate As Boolean
         End Structure
