@@ -35,7 +35,7 @@ Partial Public Class arInvBillA4
     ''' Runs once per record fetch. The count lives on this instance and nothing here resets it, so
     ''' running the same instance again keeps counting from the last total.
     ''' </summary>
-    Private Sub FetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub FetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
         _fetchCount = _fetchCount + Support.ResourceReader.ReadInt32(161888)
         ' The limit is read from the active document's settings on every fetch, so a change there
         ' takes effect on the next record. Once the count passes the limit, one flag is passed to
@@ -47,7 +47,7 @@ Partial Public Class arInvBillA4
         End If
     End Sub
 
-    Private Sub UpdatePageNumber(sender As Object, e As System.EventArgs)
+    Private Sub UpdatePageNumber(sender As Object, e As System.EventArgs) Handles Me.ReportStart
         ' Depending on the counter's comparison with a threshold, the counter either restarts at a
         ' fixed value or is advanced by a step.
         If If(_instanceCount < Support.ResourceReader.ReadInt32(161900), 1, 0) = Support.ResourceReader.ReadInt32(161904) Then
@@ -60,7 +60,7 @@ Partial Public Class arInvBillA4
     ''' <summary>
     ''' Page settings are applied here at page start, before any fields are filled for the new page.
     ''' </summary>
-    Private Sub ConfigurePage(sender As Object, e As System.EventArgs)
+    Private Sub ConfigurePage(sender As Object, e As System.EventArgs) Handles Me.PageStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161916)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.ResourceReader.ReadSingle(161920))

@@ -6,14 +6,14 @@ Partial Public Class arInvBillA4
     ''' from text implicitly, so a field holding text that is not a number throws when it is
     ''' converted.
     ''' </summary>
-    Private Sub HandleReportStart(sender As Object, e As EventArgs)
+    Private Sub HandleReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
 
         Dim Frm As frmInvBillDetail = frmInvBillDetail
 
-        With frmInvBill
+        With frmInvBillDetail
 
-            ' Inside this inner With, a leading dot refers to Frm, not frmInvBill. After its End
-            ' With, the dot refers to frmInvBill again.
+            ' Inside this inner With, a leading dot refers to Frm. After its End With, the dot
+            ' refers to the outer With's window again; both are the bill window.
             With Frm
 
                 Me.txtInvCurr.Text = Math.Round(.txtInvTotalBeforDisc.Text, 2)
@@ -65,14 +65,14 @@ Partial Public Class arInvBillA4
                 If IsChecked(.chkdiscount) Then
                     If IsChecked(.radioPercent) Then
                         ' Math.Abs makes a negative discount print as a positive amount.
-                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + GetTrsltn("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
+                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
+                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + Support.LocRM.GetString("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
                     ElseIf IsChecked(.radioValue) Then
-                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + GetTrsltn("Currency") + " " + CStr(Math.Abs(.txtORDERDISCOUNTVALUE.Text)) + " ", "")
+                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
+                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + Support.LocRM.GetString("Currency") + " " + CStr(Math.Abs(.txtORDERDISCOUNTVALUE.Text)) + " ", "")
                     ElseIf IsChecked(.rdSlice) Then
-                        Me.txtOrderArabicDiscount.Text = IIf(.txtOrderSliceQTY.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + GetTrsltn("DiscSlice") + " " + CStr(Math.Abs(.txtOrderQTYValue.Text)) + " " + CStr(Math.Abs(.txtOrderSliceQTY.Text)) + " " + GetTrsltn("Slice"), "")
+                        Me.txtOrderArabicDiscount.Text = IIf(.txtOrderSliceQTY.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
+                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + Support.LocRM.GetString("DiscSlice") + " " + CStr(Math.Abs(.txtOrderQTYValue.Text)) + " " + CStr(Math.Abs(.txtOrderSliceQTY.Text)) + " " + Support.LocRM.GetString("Slice"), "")
                     End If
                 Else
                     Me.txtOrderArabicDiscount.Text = ""
@@ -91,23 +91,23 @@ Partial Public Class arInvBillA4
 
 
                 If Queries.IsInvTransTypeCashReturn(.InvoiceTypeID) Or Queries.IsInvTransTypeVisaReturn(.InvoiceTypeID) Or Queries.IsInvTransTypeCreditReturn(.InvoiceTypeID) Then
-                    Me.txtArabicTotwithTax.Text = GetTrsltn("Total") + " " + GetTrsltn("Reasonofreturn") + " " + GetTrsltn("afterdiscounttax") + " " + Me.txtArabicTotalAftdiscount.Text
+                    Me.txtArabicTotwithTax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("Reasonofreturn") + " " + Support.LocRM.GetString("afterdiscounttax") + " " + Me.txtArabicTotalAftdiscount.Text
                 Else
-                    Me.txtArabicTotwithTax.Text = GetTrsltn("Total") + " " + GetTrsltn("afterdiscounttax") + " " + Me.txtArabicTotalAftdiscount.Text
+                    Me.txtArabicTotwithTax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("afterdiscounttax") + " " + Me.txtArabicTotalAftdiscount.Text
                 End If
 
             End With
 
-            ' From here on, the dot refers to frmInvBill.
-            Me.txtCashTax.Text = GetTrsltn("Tax")
-            Me.txtCashdiscount.Text = GetTrsltn("Discount")
+            ' From here on, the dot refers to the outer With's window.
+            Me.txtCashTax.Text = Support.LocRM.GetString("Tax")
+            Me.txtCashdiscount.Text = Support.LocRM.GetString("Discount")
 
-            Me.txtCashunit.Text = GetTrsltn("Curr")
-            Me.txtCashSum.Text = GetTrsltn("SumItems")
-            Me.txtCashTotValue.Text = GetTrsltn("Total") + " " + GetTrsltn("TotalValue")
-            Me.txtCashTotalDisc.Text = GetTrsltn("Total") + " " + GetTrsltn("discount")
-            Me.txtCashTotAfterDisc.Text = GetTrsltn("Total") + " " + GetTrsltn("afterdiscount")
-            Me.txtCashTotaftertax.Text = GetTrsltn("Total") + " " + GetTrsltn("afterdiscounttax")
+            Me.txtCashunit.Text = Support.LocRM.GetString("Curr")
+            Me.txtCashSum.Text = Support.LocRM.GetString("SumItems")
+            Me.txtCashTotValue.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("TotalValue")
+            Me.txtCashTotalDisc.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("discount")
+            Me.txtCashTotAfterDisc.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("afterdiscount")
+            Me.txtCashTotaftertax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("afterdiscounttax")
 
             ' These two are rounded without multiplying by the currency rate, unlike the cash
             ' totals below them.
@@ -130,8 +130,8 @@ Partial Public Class arInvBillA4
                 Me.txtCashOrderDiscValue.Text = Math.Round(.txtOrderCashDisc.Text * .txtcurrancyrate.Text, 2)
                 ' Multiplying by 1 makes this a numeric test, so "0.00" counts as no discount
                 ' here.
-                Me.txtOrderCashArabicDiscount.Text = If(.txtPercentValue.Text * 1 <> 0, GetTrsltn("DiscCulc") + " " + Me.txtCurrencysym.Text + " " _
-                                        + CStr(Math.Abs(.txtOrderCashDisc.Text)) + " " + GetTrsltn("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
+                Me.txtOrderCashArabicDiscount.Text = If(.txtPercentValue.Text * 1 <> 0, Support.LocRM.GetString("DiscCulc") + " " + Me.txtCurrencysym.Text + " " _
+                                        + CStr(Math.Abs(.txtOrderCashDisc.Text)) + " " + Support.LocRM.GetString("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
             Else
                 Me.txtCashOrderDiscValue.Text = ""
                 Me.txtOrderCashArabicDiscount.Text = ""
@@ -143,9 +143,9 @@ Partial Public Class arInvBillA4
 
             ' These checks get no invoice type ID, unlike the ones in the detail block above.
             If IsInvTransTypeCashReturn() Or IsInvTransTypeVisaReturn() Or IsInvTransTypeCreditReturn() Then
-                Me.txtArabicCashAfterTax.Text = GetTrsltn("Total") + " " + GetTrsltn("Reasonofreturn") + " " + GetTrsltn("afterdiscounttax") + " " + Me.txtArabicCashAftDisccurrancy.Text
+                Me.txtArabicCashAfterTax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("Reasonofreturn") + " " + Support.LocRM.GetString("afterdiscounttax") + " " + Me.txtArabicCashAftDisccurrancy.Text
             Else
-                Me.txtArabicCashAfterTax.Text = GetTrsltn("Total") + " " + GetTrsltn("afterdiscounttax") + " " + Me.txtArabicCashAftDisccurrancy.Text
+                Me.txtArabicCashAfterTax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("afterdiscounttax") + " " + Me.txtArabicCashAftDisccurrancy.Text
             End If
             ' The slice section is always zeroed and hidden for the cash part.
             Me.txtSliceCashQty.Text = 0

@@ -18,43 +18,43 @@ Partial Public Class frmInvBillDetail
 
 #End Region
 
-#Region "==================== grvInvBillDet Grid ===================="
+#Region "==================== ItemsGrid Grid ===================="
 
-    Private Sub HandleGridCellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub HandleGridCellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellContentClick
     End Sub
 
-    Private Sub ShowDatePickerForCell(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ShowDatePickerForCell(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellClick
         Dim myRect As Rectangle
         ' The cases are column positions counted from a base offset, not raw column indexes.
         Select Case e.ColumnIndex - ResourceReader.ReadInt32(50744)
             Case 0
                 ' The picker is hosted inside the grid because GetCellDisplayRectangle returns
                 ' coordinates relative to the grid, so Location below lines up with the cell.
-                grvInvBillDet.Controls.Add(_billDatePicker)
-                _billDatePicker.Format = CType(ResourceReader.ReadInt32(50748), DateTimePickerFormat)
+                ItemsGrid.Controls.Add(_cellDatePicker)
+                _cellDatePicker.Format = CType(ResourceReader.ReadInt32(50748), DateTimePickerFormat)
                 ' The rectangle is empty when the cell is scrolled out of view, which would give
                 ' the picker zero size.
-                myRect = grvInvBillDet.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, ResourceReader.ReadInt32(50752) <> 0)
-                With _billDatePicker
+                myRect = ItemsGrid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, ResourceReader.ReadInt32(50752) <> 0)
+                With _cellDatePicker
                     .Size = New Size(myRect.Width, myRect.Height)
                 End With
-                _billDatePicker.Font = New Font(StringTable2.GetString(538), ResourceReader.ReadSingle(50756))
-                With _billDatePicker
+                _cellDatePicker.Font = New Font(StringTable2.GetString(538), ResourceReader.ReadSingle(50756))
+                With _cellDatePicker
                     .Location = New Point(myRect.X, myRect.Y)
                 End With
                 ' CDate throws if the current cell holds a value that cannot be converted to a
                 ' date, so the picker only opens over cells already holding one.
-                _billDatePicker.Value = CDate(grvInvBillDet.CurrentCell.Value)
-                _billDatePicker.Visible = ResourceReader.ReadInt32(50760) <> 0
+                _cellDatePicker.Value = CDate(ItemsGrid.CurrentCell.Value)
+                _cellDatePicker.Visible = ResourceReader.ReadInt32(50760) <> 0
                 ' Handlers are removed before being added because this runs on every click.
                 ' Without the removal, each click would attach another copy, and one date change
                 ' would write the cell several times.
-                RemoveHandler _billDatePicker.ValueChanged, AddressOf OnDatePickerChanged
-                RemoveHandler _billDatePicker.PreviewKeyDown, AddressOf OnDatePickerPreviewKeyDown
-                AddHandler _billDatePicker.ValueChanged, AddressOf OnDatePickerChanged
-                AddHandler _billDatePicker.PreviewKeyDown, AddressOf OnDatePickerPreviewKeyDown
+                RemoveHandler _cellDatePicker.ValueChanged, AddressOf OnDatePickerChanged
+                RemoveHandler _cellDatePicker.PreviewKeyDown, AddressOf OnDatePickerPreviewKeyDown
+                AddHandler _cellDatePicker.ValueChanged, AddressOf OnDatePickerChanged
+                AddHandler _cellDatePicker.PreviewKeyDown, AddressOf OnDatePickerPreviewKeyDown
             Case 5
-                Me.ApplyEntryText(grvInvBillDet.Columns(e.ColumnIndex).Name)
+                Me.ApplyEntryText(ItemsGrid.Columns(e.ColumnIndex).Name)
                 Call cmbBillDetCus.Focus()
         End Select
     End Sub
@@ -62,7 +62,7 @@ Partial Public Class frmInvBillDetail
     Private Sub OnDatePickerChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The cell receives a formatted string rather than a Date, and it is rewritten on every
         ' ValueChanged while the user moves through dates.
-        grvInvBillDet.CurrentCell.Value = Format(_billDatePicker.Value, StringTable2.GetString(22572))
+        ItemsGrid.CurrentCell.Value = Format(_cellDatePicker.Value, StringTable2.GetString(22572))
     End Sub
 
     Private Sub OnDatePickerPreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs)
@@ -76,28 +76,28 @@ Partial Public Class frmInvBillDetail
         ' case-insensitive when true.
         If String.Compare(pText, StringTable2.GetString(9452), ResourceReader.ReadInt32(50768) <> 0) = ResourceReader.ReadInt32(50772) Then
             ' Totals are recalculated after the removal so they no longer include the removed row.
-            grvInvBillDet.Rows.Remove(grvInvBillDet.CurrentRow)
+            ItemsGrid.Rows.Remove(ItemsGrid.CurrentRow)
             CalculateBillTotals()
         End If
         Call cmbBillDetCus.Focus()
     End Sub
 
-    Private Sub OnGridCellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
-        _billDatePicker.Visible = ResourceReader.ReadInt32(50776) <> 0
+    Private Sub OnGridCellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellEnter
+        _cellDatePicker.Visible = ResourceReader.ReadInt32(50776) <> 0
     End Sub
 
-    Private Sub HandleGridCellValueCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub HandleGridCellValueCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellEndEdit
         Dim colIndex As Integer = e.ColumnIndex
         If colIndex = ResourceReader.ReadInt32(50780) Then
-            If grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50784)).Value > grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50788)).Value Then grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50796)).Value = grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50800)).Value
+            If ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50784)).Value > ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50788)).Value Then ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50796)).Value = ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50800)).Value
             ' Cell values are Objects here, so the comparison above and this product are
             ' late-bound. Totals are recalculated only after this derived cell is written.
-            grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50804)).Value = grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50808)).Value * grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50812)).Value
+            ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50804)).Value = ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50808)).Value * ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50812)).Value
             CalculateBillTotals()
         End If
     End Sub
 
-    Private Sub OnGridKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnGridKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ItemsGrid.KeyDown
         If CInt(e.KeyCode) = ResourceReader.ReadInt32(50816) Then
             ' The key is marked handled before the replacement keystroke is queued, so the grid
             ' never acts on both.
@@ -106,27 +106,27 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub SaveGridLayout(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SaveGridLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles BillDatePicker.ValueChanged, DueDatePicker.ValueChanged
         ' CDate throws if either date text cannot be parsed. The same calculation runs on exit.
-        txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(dtlBillDate.Text), CDate(dtlBillDueDate.Text))
+        txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(BillDatePicker.Text), CDate(DueDatePicker.Text))
     End Sub
 
-    Private Sub OnGridKeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnGridKeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ItemsGrid.KeyUp
         If CInt(e.KeyCode) = ResourceReader.ReadInt32(50824) Then
             e.Handled = ResourceReader.ReadInt32(50828) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub SaveGridLayoutOnExit(ByVal sender As Object, ByVal e As System.EventArgs)
-        txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(dtlBillDate.Text), CDate(dtlBillDueDate.Text))
+    Private Sub SaveGridLayoutOnExit(ByVal sender As Object, ByVal e As System.EventArgs) Handles DueDatePicker.Leave
+        txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(BillDatePicker.Text), CDate(DueDatePicker.Text))
     End Sub
 
 #End Region
 
 #Region "==================== Textbox : KeyPress ===================="
 
-    Private Sub OnAmountKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnAmountKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInvTotal.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(50832) Then
             e.Handled = ResourceReader.ReadInt32(50836) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -135,7 +135,7 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub OnQuantityKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnQuantityKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOrderQTYValue.KeyPress
         Dim isAccept As Byte
         ' Either test passing is enough, so the first branch is taken unless both report null.
         If (Not cusOrderAvgWeight.IsNull OrElse Not cusOrderAvgWeight.IsNullOrEmpty) Then
@@ -157,7 +157,7 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub FilterKeyPressDecimal(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterKeyPressDecimal(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtcurrancyrate.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(50864) Then
             e.Handled = ResourceReader.ReadInt32(50868) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -166,7 +166,7 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub FilterKeyPressNumeric(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterKeyPressNumeric(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCopies.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(50876) Then
             e.Handled = ResourceReader.ReadInt32(50880) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -175,7 +175,7 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub FilterKeyPressSpace(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterKeyPressSpace(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRefBillNo.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(50888) Then
             e.Handled = ResourceReader.ReadInt32(50892) <> 0
             SendKeys.Send(StringTable2.GetString(11733))
@@ -184,7 +184,7 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub FilterKeyPressTab(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterKeyPressTab(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtReference.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(50900) Then
             e.Handled = ResourceReader.ReadInt32(50904) <> 0
             SendKeys.Send(StringTable2.GetString(11733))

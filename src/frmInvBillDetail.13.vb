@@ -12,7 +12,7 @@ Imports Support
 Partial Public Class frmInvBillDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub HandleAmountKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleAmountKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPercentValue.KeyPress
         If Asc(e.KeyChar) = 13 Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
@@ -26,7 +26,7 @@ Partial Public Class frmInvBillDetail
     ''' Enter is consumed so it does not reach the box as a character; focus moves to the next tab
     ''' stop, wrapping after the last control.
     ''' </summary>
-    Private Sub HandleRateKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleRateKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCntcurrencyRate.KeyPress
         If Asc(e.KeyChar) = 13 Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
@@ -40,56 +40,56 @@ Partial Public Class frmInvBillDetail
     ''' These KeyDown handlers share one rule: Enter moves focus forward through tab stops,
     ''' including nested controls, and wraps at the end.
     ''' </summary>
-    Private Sub HandleKeyDownCode50936(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDownCode50936(sender As Object, e As KeyEventArgs) Handles ddlInwardOutward.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
         End If
     End Sub
 
-    Private Sub HandleKeyDownCode50944(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDownCode50944(sender As Object, e As KeyEventArgs) Handles ddlRefBillType.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
         End If
     End Sub
 
-    Private Sub HandleKeyDownCode50952(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDownCode50952(sender As Object, e As KeyEventArgs) Handles cmbType.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
         End If
     End Sub
 
-    Private Sub HandleKeyDownCode50960(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDownCode50960(sender As Object, e As KeyEventArgs) Handles cmbMode.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
         End If
     End Sub
 
-    Private Sub HandleKeyDownCode50968(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDownCode50968(sender As Object, e As KeyEventArgs) Handles cmbBillType.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
         End If
     End Sub
 
-    Private Sub HandleKeyDownCode50976(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDownCode50976(sender As Object, e As KeyEventArgs) Handles cmbStation.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
         End If
     End Sub
 
-    Private Sub HandleKeyDownCode50984(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDownCode50984(sender As Object, e As KeyEventArgs) Handles cmbPrintType.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
         End If
     End Sub
 
-    Private Sub HandleCodeKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleCodeKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtItemCode.KeyPress
         If Asc(e.KeyChar) = 13 Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
@@ -101,7 +101,7 @@ Partial Public Class frmInvBillDetail
 
     End Sub
 
-    Private Sub ShowEmployeeLookup(sender As Object, e As EventArgs)
+    Private Sub ShowEmployeeLookup(sender As Object, e As EventArgs) Handles EmployeeButton.Click
         ' The value is cleared before the dialog opens, so only a value set while it is open can
         ' trigger a load. It is cleared again afterwards so later readers see no leftover value.
         DatabaseModule.UserName = ""
@@ -116,7 +116,7 @@ Partial Public Class frmInvBillDetail
         DatabaseModule.UserName = ""
     End Sub
 
-    Private Sub HandleTextKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleTextKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNarration.KeyPress
         If Asc(e.KeyChar) = 13 Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
@@ -126,9 +126,9 @@ Partial Public Class frmInvBillDetail
 
     End Sub
 
-    Private Sub SyncSelectionState(sender As Object, e As EventArgs)
+    Private Sub SyncSelectionState(sender As Object, e As EventArgs) Handles ItemComboBox.SelectedIndexChanged
         ' The insert button shows only while the first entry (index 0) is selected.
-        If cmbItemNo.SelectedIndex = CDec(vbFalse) Then
+        If ItemComboBox.SelectedIndex = CDec(vbFalse) Then
             btnInsertNewItem.Visible = CBool(vbTrue)
         Else
             btnInsertNewItem.Visible = CBool(vbFalse)
@@ -136,7 +136,7 @@ Partial Public Class frmInvBillDetail
 
     End Sub
 
-    Private Sub ValidateAndClearDetail(sender As Object, e As EventArgs)
+    Private Sub ValidateAndClearDetail(sender As Object, e As EventArgs) Handles btnInsertNewItem.Click
         DatabaseModule.UserName = ""
 
         AppFlags.OpenedForEdit = CBool(vbFalse)
@@ -150,23 +150,23 @@ Partial Public Class frmInvBillDetail
         ' AllowNew is set to True whether or not anything was saved.
         AppFlags.AllowNew = CBool(vbTrue)
         DatabaseModule.UserName = ""
-        Dim focused As Boolean = Me.cmbCustomerNumber.Focus()
+        Dim focused As Boolean = Me.CustomerComboBox.Focus()
     End Sub
 
-    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles txtAgent.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.Handled = CBool(vbTrue)
             SelectNextControl(ActiveControl, CBool(vbTrue), CBool(vbTrue), CBool(vbTrue), CBool(vbTrue))
         End If
     End Sub
 
-    Private Sub MoveGridRowUp(sender As Object, e As EventArgs)
-        If Me.DataGridView1.RowCount = 0 Then
+    Private Sub MoveGridRowUp(sender As Object, e As EventArgs) Handles MoveUpButton.Click
+        If Me.ItemsGrid.RowCount = 0 Then
             Exit Sub
         End If
 
         Try
-            With Me.DataGridView1
+            With Me.ItemsGrid
                 ' Only the row of the first selected cell moves, even when several cells are
                 ' selected.
                 Dim i As Integer = .SelectedCells(0).RowIndex
@@ -192,13 +192,13 @@ Partial Public Class frmInvBillDetail
         End Try
     End Sub
 
-    Private Sub MoveGridRowDown(sender As Object, e As EventArgs)
-        If Me.DataGridView1.RowCount = 0 Then
+    Private Sub MoveGridRowDown(sender As Object, e As EventArgs) Handles MoveDownButton.Click
+        If Me.ItemsGrid.RowCount = 0 Then
             Exit Sub
         End If
 
         Try
-            With Me.DataGridView1
+            With Me.ItemsGrid
                 Dim i As Integer = .SelectedCells(0).RowIndex
 
                 ' The last row has nowhere lower to go.
@@ -219,9 +219,9 @@ Partial Public Class frmInvBillDetail
         End Try
     End Sub
 
-    Private Sub OnTabSelectionChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs)
+    Private Sub OnTabSelectionChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs) Handles MainTabControl.SelectedTabChanged
         ' Any tab index other than 0, 1 or 2 leaves both buttons as they were.
-        Select Case SuperTabControl1.SelectedTabIndex
+        Select Case MainTabControl.SelectedTabIndex
             Case 0
                 Me.btnSaveItem.Visible = CBool(vbTrue)
                 Me.btnDeleteItem.Visible = CBool(vbTrue)

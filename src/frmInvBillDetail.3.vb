@@ -4,6 +4,21 @@ Partial Public Class frmInvBillDetail
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' The bill's invoice transaction type (Queries.InvTransType); 0 while none is set.
+    ''' </summary>
+    Friend InvoiceTypeID As Integer
+
+    ''' <summary>
+    ''' Fills the bill type lists with the kinds that SetPropertiesToUI looks up.
+    ''' </summary>
+    Private Sub LoadListOfValues()
+        ddlInwardOutward.Items.Clear()
+        ddlInwardOutward.Items.AddRange(New Object() {"Inward", "Outward", "Purchase Order", "Sales & Total Order"})
+        ddlRefBillType.Items.Clear()
+        ddlRefBillType.Items.AddRange(New Object() {"Purchase Order", "Sales & Total Order"})
+    End Sub
+
+    ''' <summary>
     ''' Resets the screen for a new bill. Each lookup box's Tag holds its record id, and the account
     ''' box gets the stored default id.
     ''' </summary>
@@ -34,25 +49,25 @@ Partial Public Class frmInvBillDetail
         txtAgent.Tag = 0
         txtAccount.Tag = 0
 
-        txtBillNo.Text = ""
+        txtBillNumber.Text = ""
         txtRefBillNo.Text = ""
 
-        dtpBillDate.Value = Today
-        dtpDueDate.Value = Today
+        BillDatePicker.Value = Today
+        DueDatePicker.Value = Today
         dtpRefBillDate.Value = Today
 
-        txtDueDays.Text = StringDateHelpers.FormatDayDifference(dtpBillDate.Value, dtpDueDate.Value)
+        txtDueDays.Text = StringDateHelpers.FormatDayDifference(BillDatePicker.Value, DueDatePicker.Value)
 
         ' An empty stored remark leaves the remark box blank.
-        If RecordStore.Product.DefaultRemarks <> "" Then
-            txtRemarks.Text = RecordStore.Product.DefaultRemarks
+        If RecordStore.Product.Remarks <> "" Then
+            RemarksTextBox.Text = RecordStore.Product.Remarks
         Else
-            txtRemarks.Text = ""
+            RemarksTextBox.Text = ""
         End If
 
         Dim dtmToday As Date = Today
         ' The due date is today plus DefaultDueDays, so 30 gives a date 30 days ahead.
-        dtpDueDate.Value = dtmToday.AddDays(RecordStore.Product.DefaultDueDays)
+        DueDatePicker.Value = dtmToday.AddDays(RecordStore.Product.DefaultDueDays)
 
         txtAccount.Text = DatabaseModule.GetRecordText(RecordStore.Product.DefaultAccountId)
         txtAccount.Tag = RecordStore.Product.DefaultAccountId

@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmInvBillDetail
     Inherits System.Windows.Forms.Form
 
-    Private _database As clsDataBase
+    Private _database As New clsDataBase
 
     ''' <summary>
     ''' Loads the detail rows selected by the given SQL fragment into txtNum. With no argument, only
@@ -46,7 +46,7 @@ Partial Public Class frmInvBillDetail
     ''' When ckFodecComput is checked, the number is rebuilt before txtFodec is switched. When it is
     ''' unchecked, the value is cleared first.
     ''' </summary>
-    Private Sub HandleStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckFodecComput.CheckedChanged
         If BoolConverter.Invoke(ckFodecComput) Then
             RefreshBillTotals()
             DepositHolder.Invoke(txtFodec, Support.ConstantTable.ReadInt32(49232) <> 0)
@@ -64,7 +64,7 @@ Partial Public Class frmInvBillDetail
     Private Sub RefreshBillTotals()
         ' DatabaseModule.SqlText is shared state. Every later query in this method replaces it, so
         ' each query must be run before the next assignment.
-        DatabaseModule.SqlText = DayHolder.Run(StringTable2.GetString(18980), SelfHolder007.Run(RecordStore.Defaults.Key))
+        DatabaseModule.SqlText = DayHolder.Run(StringTable2.GetString(18980), SelfHolder007.Run(RecordStore.Defaults.CompanyId))
         Dim lengthValue As Byte
         Dim secondPart As String
         Dim useDate As Boolean

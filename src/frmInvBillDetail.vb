@@ -25,12 +25,12 @@ Partial Class frmInvBillDetail
     ''' <summary>
     ''' Both calls run on every close, whatever the close reason, and each is given this form.
     ''' </summary>
-    Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Global.Support.SlotHolder062.Attach(Me)
         Global.Support.XericHolder.Invoke(Me)
     End Sub
 
-    Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Each case is an offset from a base value read at run time, not a raw key code. Offsets 1
         ' and 4, and any other key, do nothing, and the key is never marked as handled here.
         Select Case CInt(Global.Support.PurchaseLedger.Attach(e)) - Global.Support.ResourceReader.ReadInt32(47544)

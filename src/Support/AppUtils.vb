@@ -97,5 +97,43 @@ Friend Module AppUtils
         If Integer.TryParse(text, value) Then Return value
         Return defaultValue
     End Function
+
+    ''' <summary>
+    ''' The two answers that the amount-in-words text takes as its last argument.
+    ''' </summary>
+    Friend Enum BooleanEnum
+        [False] = 0
+        [True] = 1
+    End Enum
+
+    ''' <summary>
+    ''' The general settings that the printed bills follow.
+    ''' </summary>
+    Friend ReadOnly BXGeneralSettings As New GeneralSettings()
+
+    ''' <summary>
+    ''' The amount in words (StaffRoster.AmountToWords) followed by the currency. The wording
+    ''' choice in the last argument does not change this plain spelling.
+    ''' </summary>
+    Friend Function NumToStringArabic(ByVal amount As String, ByVal currency As String, ByVal wording As BooleanEnum) As String
+        Return Support.StaffRoster.AmountToWords(Val(amount)) & " " & currency
+    End Function
+
+    ''' <summary>
+    ''' True when the check box or option button is ticked.
+    ''' </summary>
+    Friend Function IsChecked(ByVal box As Control) As Boolean
+        If TypeOf box Is CheckBox Then Return DirectCast(box, CheckBox).Checked
+        If TypeOf box Is RadioButton Then Return DirectCast(box, RadioButton).Checked
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The text, or Nothing when it holds nothing but blanks.
+    ''' </summary>
+    Friend Function IsEmptyThenNull(ByVal text As String) As String
+        If text Is Nothing OrElse text.Trim().Length = 0 Then Return Nothing
+        Return text
+    End Function
 End Module
 End Namespace

@@ -145,6 +145,13 @@ Namespace Global.Support
             ''' <summary>Which bills the cash list's bill search shows.</summary>
             Public PBrowseFlag As Byte
             ''' <summary>
+            ''' A new bill's days until due and its account, and the company's further address lines,
+            ''' second name and address layout that the printed bills show.
+            ''' </summary>
+            Public DefaultDueDays, DefaultAccountId As Integer
+            Public Address2, Address3, Address4, CompanyNameAlt As String
+            Public AltLayout As Boolean
+            ''' <summary>
             ''' The settings row as DatabaseModule.LoadSettings reads it, one field per column in its order.
             ''' </summary>
             Public Setting01, Setting02, Setting03, Setting04, Setting05, Setting06, Setting07, Setting08, Setting10, Setting11, Setting16, Setting17, Setting24, Setting25, Setting26, Setting27, Setting32, Setting33, Setting34, Setting35 As String

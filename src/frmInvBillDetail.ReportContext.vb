@@ -1,0 +1,14 @@
+Namespace Global.Support
+Partial Friend NotInheritable Class ReportContext
+    Partial Friend NotInheritable Class OpenWindows
+        ''' <summary>
+        ''' The invoice bill window, whose bill lines, totals and print choices the bill report reads.
+        ''' </summary>
+        Friend ReadOnly Property InvBillDetail As Global.BelriRia.frmInvBillDetail
+            Get
+                Return Global.BelriRia.My.MyProject.Forms.frmInvBillDetail
+            End Get
+        End Property
+    End Class
+End Class
+End Namespace
