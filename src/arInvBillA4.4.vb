@@ -16,22 +16,22 @@ Partial Public Class arInvBillA4
             ' refers to the outer With's window again; both are the bill window.
             With Frm
 
-                Me.txtInvCurr.Text = Math.Round(.txtInvTotalBeforDisc.Text, 2)
-                Me.txtInvDisValue.Text = Math.Round(.txtTotalDiscValue.Text, 2)
+                Me.txtInvCurr.Text = Math.Round(CDbl(.txtInvTotalBeforDisc.Text), 2)
+                Me.txtInvDisValue.Text = Math.Round(CDbl(.txtTotalDiscValue.Text), 2)
 
-                Me.txtInvAllTotalAfterDisc.Text = Math.Round(.txtInvTotalAftertDisc.Text, 2)
+                Me.txtInvAllTotalAfterDisc.Text = Math.Round(CDbl(.txtInvTotalAftertDisc.Text), 2)
                 ' Only the part before the first "." is compared to zero. For example, "0.75"
                 ' prints 0.75 and "12.50" prints blank.
                 Dim invBuyPrice As String() = .txtInvBuyPrice.Text.Split(".")
                 If (invBuyPrice(0)) = 0 Then
-                    Me.txtInvbuyDel.Text = Math.Round(.txtInvBuyPrice.Text, 2)
+                    Me.txtInvbuyDel.Text = Math.Round(CDbl(.txtInvBuyPrice.Text), 2)
                 Else
                     Me.txtInvbuyDel.Text = ""
                 End If
 
                 If .chkBuyPrice.Checked Then
                     If IsEmptyThenNull(.txtBuyCurr.Text) = "€" Then
-                        Me.txtbuyprice.Text = Math.Round(If(IsEmptyThenNull(.txtBuyForCurr.Text) = "", "0", .txtBuyForCurr.Text), 2)
+                        Me.txtbuyprice.Text = Math.Round(CDbl(If(IsEmptyThenNull(.txtBuyForCurr.Text) = "", "0", .txtBuyForCurr.Text)), 2)
                         Me.txtbuycur.Text = .txtBuyCurr.Text
                     Else
                         Me.txtbuyprice.Text = Math.Round(IIf(IsEmptyThenNull(.txtInvBuyPrice.Text) = "", "0", .txtInvBuyPrice.Text), 2)
@@ -43,7 +43,7 @@ Partial Public Class arInvBillA4
 
                 If .chkSellPrice.Checked Then
                     If IsEmptyThenNull(.txtSellCurr.Text) = "€" Then
-                        Me.txtsellprice.Text = Math.Round(If(IsEmptyThenNull(.txtSellforCurr.Text) = "", "0", .txtSellforCurr.Text), 2)
+                        Me.txtsellprice.Text = Math.Round(CDbl(If(IsEmptyThenNull(.txtSellforCurr.Text) = "", "0", .txtSellforCurr.Text)), 2)
                         ' This branch also writes txtbuycur, so when both price boxes are checked
                         ' the sell currency is the one shown.
                         Me.txtbuycur.Text = .txtSellCurr.Text
@@ -66,13 +66,13 @@ Partial Public Class arInvBillA4
                     If IsChecked(.radioPercent) Then
                         ' Math.Abs makes a negative discount print as a positive amount.
                         Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + Support.LocRM.GetString("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
+                                                + CStr(Math.Abs(CDbl(.txtTotalDiscValue.Text))) + " " + Support.LocRM.GetString("This") + " " + CStr(Math.Abs(CDbl(.txtPercentValue.Text))) + " ", "")
                     ElseIf IsChecked(.radioValue) Then
                         Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + Support.LocRM.GetString("Currency") + " " + CStr(Math.Abs(.txtORDERDISCOUNTVALUE.Text)) + " ", "")
+                                                + CStr(Math.Abs(CDbl(.txtTotalDiscValue.Text))) + " " + Support.LocRM.GetString("Currency") + " " + CStr(Math.Abs(CDbl(.txtORDERDISCOUNTVALUE.Text))) + " ", "")
                     ElseIf IsChecked(.rdSlice) Then
                         Me.txtOrderArabicDiscount.Text = IIf(.txtOrderSliceQTY.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + Support.LocRM.GetString("DiscSlice") + " " + CStr(Math.Abs(.txtOrderQTYValue.Text)) + " " + CStr(Math.Abs(.txtOrderSliceQTY.Text)) + " " + Support.LocRM.GetString("Slice"), "")
+                                                + CStr(Math.Abs(CDbl(.txtTotalDiscValue.Text))) + " " + Support.LocRM.GetString("DiscSlice") + " " + CStr(Math.Abs(CDbl(.txtOrderQTYValue.Text))) + " " + CStr(Math.Abs(CDbl(.txtOrderSliceQTY.Text))) + " " + Support.LocRM.GetString("Slice"), "")
                     End If
                 Else
                     Me.txtOrderArabicDiscount.Text = ""
@@ -111,8 +111,8 @@ Partial Public Class arInvBillA4
 
             ' These two are rounded without multiplying by the currency rate, unlike the cash
             ' totals below them.
-            Me.txtInvCashTotalValue.Text = Math.Round(.txtOrderCashSum.Text, 2)
-            Me.txtInvCashdiscount.Text = Math.Round(.txtOrderCashDisc.Text, 2)
+            Me.txtInvCashTotalValue.Text = Math.Round(CDbl(.txtOrderCashSum.Text), 2)
+            Me.txtInvCashdiscount.Text = Math.Round(CDbl(.txtOrderCashDisc.Text), 2)
             Me.txtInvCashTotalAfterDisc.Text = Math.Round(.txtOrderCashTotal.Text * .txtcurrancyrate.Text, 2)
             Me.txtinvCashAfterTax.Text = Math.Round(.txtOrderCashTotalWithTax.Text * .txtcurrancyrate.Text, 2)
             Me.txtinvCashTax.Text = Math.Round(.txtOrderCashTax.Text * .txtcurrancyrate.Text, 2)
@@ -131,7 +131,7 @@ Partial Public Class arInvBillA4
                 ' Multiplying by 1 makes this a numeric test, so "0.00" counts as no discount
                 ' here.
                 Me.txtOrderCashArabicDiscount.Text = If(.txtPercentValue.Text * 1 <> 0, Support.LocRM.GetString("DiscCulc") + " " + Me.txtCurrencysym.Text + " " _
-                                        + CStr(Math.Abs(.txtOrderCashDisc.Text)) + " " + Support.LocRM.GetString("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
+                                        + CStr(Math.Abs(CDbl(.txtOrderCashDisc.Text))) + " " + Support.LocRM.GetString("This") + " " + CStr(Math.Abs(CDbl(.txtPercentValue.Text))) + " ", "")
             Else
                 Me.txtCashOrderDiscValue.Text = ""
                 Me.txtOrderCashArabicDiscount.Text = ""

@@ -59,8 +59,8 @@ Partial Public Class frmInvBillDetail
 		Dim CurrentRow As DataRow
 		If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
 		Try
-			DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
-			DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.Command)
+			DatabaseModule.Command = New OleDb.OleDbCommand("", DatabaseModule.Connection)
+			DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(DatabaseModule.Command)
 			DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
 			DatabaseModule.Adapter.Dispose()
 			DatabaseModule.Command.Dispose()
