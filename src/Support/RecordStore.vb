@@ -176,6 +176,12 @@ Namespace Global.Support
             ''' </summary>
             Public Phone2, Fax2, Number, HouseNo, Building, Apartment, Sector, Municipality, Activity, CustomerName, BankAccount, TaxDetails, CaptionText, Extra1Text, Extra2Text, Note1Key, Note2Key, LegendText, AlternateContactLine, SecondLogoFile, RegistrationText As String
             Public ShowPhones, ShowPhoneLabels, UseTradeName, AltAddressFormat, IsForeign, IsHeadOffice, ShowAddress, ShowHeader1, ShowHeader2, ShowHeaderNote, ShowFooterNote, ShowCompanyName, ShowCashier, ShowPaid, ShowSecondLogo, PrintHeaderText, PrintFooterText, ShowExtra1, ShowExtra2, ShowNote1, ShowNote2, ShowLegend, ShowBankAccount As Boolean
+            ''' A new bill's days until due and its account, and the company's further address lines,
+            ''' second name and address layout that the printed bills show.
+            ''' </summary>
+            Public DefaultDueDays, DefaultAccountId As Integer
+            Public Address2, Address3, Address4, CompanyNameAlt As String
+            Public AltLayout As Boolean
             ''' <summary>
             ''' The settings row as DatabaseModule.LoadSettings reads it, one field per column in its order.
             ''' </summary>
