@@ -8,67 +8,67 @@ Partial Public Class frmInvoiceMain
     Inherits System.Windows.Forms.Form
 
     Private Sub ConfirmAndBuildGroupSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
-        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmDialog)
         Dim groupItem, totalItem, extraItem As GridGroupSummaryItem
 
         ' The grid is loaded only when the database-initialized flag, taken as 1 or 0, differs
         ' from the configured value; otherwise the grid is left as it was.
         If If(DatabaseModule.IsInitialized, 1, 0) <> ResourceReader.ReadInt32(77840) Then
-            GridBinder.Invoke(DataGridsm, LoadInvoiceTable(CByte(ResourceReader.ReadInt32(77844))))
-            InitializeGridColumns()
+            GridBinder.Invoke(gridInvMain, LoadInvoiceData(CByte(ResourceReader.ReadInt32(77844))))
+            InitializeInvoiceGridColumns()
 
             ' This returns after binding and column setup, so the grid keeps its data but gets no
             ' sorting, grouping or summaries from the steps below.
-            If PanelRegistry.Invoke(dgv) = ResourceReader.ReadInt32(77848) Then
+            If PanelRegistry.Invoke(gridViewInvMain) = ResourceReader.ReadInt32(77848) Then
                 Return
             End If
 
-            GridRefresher.Invoke(dgv)
-            CostCenters.Invoke(QuantityRounder.Invoke(dgv))
-            Holder112.Invoke(DepartmentHolder.Invoke(dgv), ResourceReader.ReadInt32(77852) <> 0)
+            GridRefresher.Invoke(gridViewInvMain)
+            CostCenters.Invoke(QuantityRounder.Invoke(gridViewInvMain))
+            Holder112.Invoke(DepartmentHolder.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77852) <> 0)
             ' Each column is looked up by name twice, once per call, so a name with no matching
             ' column fails here.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(27406)), ResourceReader.ReadInt32(77856))
-            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(27406)), ResourceReader.ReadInt32(77860) <> 0)
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(17178)), ResourceReader.ReadInt32(77864))
-            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(17178)), ResourceReader.ReadInt32(77868) <> 0)
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27406)), ResourceReader.ReadInt32(77856))
+            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27406)), ResourceReader.ReadInt32(77860) <> 0)
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(17178)), ResourceReader.ReadInt32(77864))
+            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(17178)), ResourceReader.ReadInt32(77868) <> 0)
 
             ' Each group summary item is created, configured, and then added to the view.
             ' totalItem and extraItem are also tied to the column found under their own field
             ' name, so that name must exist in the grid.
             groupItem = Holder120.Execute()
             Holder084.Invoke(groupItem, StringTable2.GetString(17178))
-            ItemHolder.Invoke(QuantityRounder.Invoke(dgv), groupItem)
+            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), groupItem)
             ' The footer mode is set after the first item is added and before the other two.
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(dgv), CType(ResourceReader.ReadInt32(77872), GroupFooterShowMode))
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77872), GroupFooterShowMode))
 
             totalItem = Holder120.Execute()
             Holder084.Invoke(totalItem, StringTable2.GetString(137844))
             SummaryTypeSetter.Invoke(totalItem, CType(ResourceReader.ReadInt32(77876), SummaryItemType))
             ScheduleHolder.Invoke(totalItem, StringTable2.GetString(139273))
-            QuarryHolder.Invoke(totalItem, CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(137844)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(dgv), totalItem)
+            QuarryHolder.Invoke(totalItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(137844)))
+            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), totalItem)
 
             extraItem = Holder120.Execute()
             Holder084.Invoke(extraItem, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(extraItem, CType(ResourceReader.ReadInt32(77880), SummaryItemType))
             ScheduleHolder.Invoke(extraItem, StringTable2.GetString(139318))
-            QuarryHolder.Invoke(extraItem, CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(18436)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(dgv), extraItem)
+            QuarryHolder.Invoke(extraItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(18436)))
+            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), extraItem)
         End If
     End Sub
 
     Private Sub SaveAndOpenExportedFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim SaveFD As SaveFileDialog
 
-        If PanelRegistry.Invoke(dgv) <> ResourceReader.ReadInt32(77884) Then
+        If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77884) Then
             Try
                 SaveFD = SelfHolder002.Execute()
                 ' The progress panel is switched here and switched back after the Try block, so a
                 ' caught exception still restores it.
                 ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77888) <> 0)
 
-                If PanelRegistry.Invoke(dgv) < ResourceReader.ReadInt32(77892) Then
+                If PanelRegistry.Invoke(gridViewInvMain) < ResourceReader.ReadInt32(77892) Then
                     ReorderRules.Invoke(SaveFD, StringTable2.GetString(33764))
                 Else
                     ReorderRules.Invoke(SaveFD, StringTable2.GetString(33835))
@@ -83,9 +83,9 @@ Partial Public Class frmInvoiceMain
                 If CInt(BranchHolder.Invoke(SaveFD)) = ResourceReader.ReadInt32(77900) Then
                     ' The chosen path decides which of the two export calls writes the grid.
                     If SlotHolder106.Execute(Formatter.Execute(AuditHolder.Invoke(SaveFD), ResourceReader.ReadInt32(77904)), StringTable2.GetString(33918), ResourceReader.ReadInt32(77908) <> 0) = ResourceReader.ReadInt32(77912) Then
-                        Holder107.Invoke(DataGridsm, AuditHolder.Invoke(SaveFD))
+                        Holder107.Invoke(gridInvMain, AuditHolder.Invoke(SaveFD))
                     Else
-                        ReceiptHolder2.Invoke(DataGridsm, AuditHolder.Invoke(SaveFD))
+                        ReceiptHolder2.Invoke(gridInvMain, AuditHolder.Invoke(SaveFD))
                     End If
 
                     ' The file is opened only after the export call returns, so the file is
@@ -108,7 +108,7 @@ Partial Public Class frmInvoiceMain
         Dim Rpt As PrintableComponentLink
         Dim PrintSys As PrintingSystem
 
-        If PanelRegistry.Invoke(dgv) <> ResourceReader.ReadInt32(77928) Then
+        If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77928) Then
             ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77932) <> 0)
             SaveFD = SelfHolder002.Execute()
 
@@ -121,13 +121,13 @@ Partial Public Class frmInvoiceMain
             If CInt(BranchHolder.Invoke(SaveFD)) = ResourceReader.ReadInt32(77940) Then
                 ' This view setting is changed before the link is built and is not changed back in
                 ' this method.
-                InstanceHolder120.Invoke(ControlAccessor.Invoke(dgv), ResourceReader.ReadInt32(77944) <> 0)
+                InstanceHolder120.Invoke(ControlAccessor.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77944) <> 0)
 
                 PrintSys = SelfHolder093.Execute()
                 Rpt = ListItemFactory.Execute(PrintSys)
-                BellHolder.Invoke(Rpt, DataGridsm)
+                BellHolder.Invoke(Rpt, gridInvMain)
 
-                ' The link is built over DataGridsm first, and this call runs before the file is
+                ' The link is built over gridInvMain first, and this call runs before the file is
                 ' written to the chosen path.
                 SlotHolder121.Invoke(Rpt)
                 ProtectedSelfHolder071.Invoke(Holder1252.Invoke(Rpt), AuditHolder.Invoke(SaveFD))
@@ -140,30 +140,30 @@ Partial Public Class frmInvoiceMain
     End Sub
 
     Private Sub InitializeInvoiceSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchNumber.Click
-        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SummaryDialog)
 
         If If(DatabaseModule.IsInitialized, 1, 0) <> ResourceReader.ReadInt32(77952) Then
-            GridBinder.Invoke(DataGridsm, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(77956)), AppFlags.CurrentFlag))
-            ConfigureGridColumns()
+            GridBinder.Invoke(gridInvMain, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(77956)), AppFlags.CurrentFlag))
+            ConfigureGridColumns2()
             SlotHolder023.Invoke(Me)
-            GridRefresher.Invoke(dgv)
-            CostCenters.Invoke(QuantityRounder.Invoke(dgv))
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(11681)), ResourceReader.ReadInt32(77960))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(dgv), CType(ResourceReader.ReadInt32(77964), GroupFooterShowMode))
+            GridRefresher.Invoke(gridViewInvMain)
+            CostCenters.Invoke(QuantityRounder.Invoke(gridViewInvMain))
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(11681)), ResourceReader.ReadInt32(77960))
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77964), GroupFooterShowMode))
 
             Dim SumItem As GridGroupSummaryItem = Holder120.Execute()
             Holder084.Invoke(SumItem, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(SumItem, CType(ResourceReader.ReadInt32(77968), SummaryItemType))
             ScheduleHolder.Invoke(SumItem, StringTable2.GetString(31885))
             ' This first item, unlike Sum2, is not tied to a column.
-            ItemHolder.Invoke(QuantityRounder.Invoke(dgv), SumItem)
+            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), SumItem)
 
             Dim Sum2 As GridGroupSummaryItem = Holder120.Execute()
             Holder084.Invoke(Sum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(Sum2, CType(ResourceReader.ReadInt32(77972), SummaryItemType))
             ScheduleHolder.Invoke(Sum2, StringTable2.GetString(31930))
-            QuarryHolder.Invoke(Sum2, CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(27584)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(dgv), Sum2)
+            QuarryHolder.Invoke(Sum2, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27584)))
+            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), Sum2)
         End If
     End Sub
 

@@ -10,17 +10,17 @@ Partial Public Class frmInvoiceMain
     Private Sub barSendByFax_ItemClick(sender As Object, e As EventArgs) Handles btnSend.Click
         AppFlags.FAXFLAG = ResourceReader.ReadInt32(78448) <> 0
         DatabaseModule.UserName = ""
-        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        Dim result As DialogResult = ShowInvoicesReport(ReportContext.ActiveDocument.DocType)
         ' Only the Else branch loads the grid; when either condition holds, nothing is shown.
-        If SlotHolder106.Invoke(DatabaseModule.UserName, "", ResourceReader.ReadInt32(78452) <> 0) = ResourceReader.ReadInt32(78456) Or CategoryTree.Invoke(DatabaseModule.UserName) Then
+        If DoPreview(DatabaseModule.UserName, "", ResourceReader.ReadInt32(78452) <> 0) = ResourceReader.ReadInt32(78456) Or PFrm.getDefaultPrinter(DatabaseModule.UserName) Then
         Else
             ' FillInvCopies also clears the filter box, updates the count label and sets the
             ' buttons, so it runs before the grid is set up.
-            DataGridsm.DataSource = FillInvCopies()
+            InvCopiesGridControl.DataSource = FillInvCopies()
             InitializeInvoiceGrid2()
-            dgv.OptionsBehavior.Editable = ResourceReader.ReadInt32(78460) <> 0
+            InvCopiesGridView.OptionsBehavior.Editable = ResourceReader.ReadInt32(78460) <> 0
             Dim gs, gs1, gs2 As GridGroupSummaryItem
-            With dgv
+            With InvCopiesGridView
                 ' These column names must match columns created in FillInvCopies, or the grouping
                 ' and summaries have no column to use.
                 .Columns(StringTable2.GetString(27406)).GroupIndex = ResourceReader.ReadInt32(78464)
@@ -28,34 +28,34 @@ Partial Public Class frmInvoiceMain
                 .Columns(StringTable2.GetString(17178)).GroupIndex = ResourceReader.ReadInt32(78472)
                 .Columns(StringTable2.GetString(17092)).Visible = ResourceReader.ReadInt32(78476) <> 0
             End With
-            dgv.OptionsCustomization.AllowGroup = ResourceReader.ReadInt32(78480) <> 0
-            dgv.OptionsView.ShowGroupPanel = ResourceReader.ReadInt32(78484) <> 0
-            dgv.OptionsView.GroupFooterShowMode = CType(ResourceReader.ReadInt32(78488), GroupFooterShowMode)
+            InvCopiesGridView.OptionsCustomization.AllowGroup = ResourceReader.ReadInt32(78480) <> 0
+            InvCopiesGridView.OptionsView.ShowGroupPanel = ResourceReader.ReadInt32(78484) <> 0
+            InvCopiesGridView.OptionsView.GroupFooterShowMode = CType(ResourceReader.ReadInt32(78488), GroupFooterShowMode)
 
             gs = New GridGroupSummaryItem
             With gs
                 .FieldName = StringTable2.GetString(17178)
                 .SummaryType = CType(ResourceReader.ReadInt32(78492), SummaryItemType)
                 .DisplayFormat = StringTable2.GetString(139318)
-                .ShowInGroupColumnFooter = dgv.Columns(StringTable2.GetString(17178))
+                .ShowInGroupColumnFooter = InvCopiesGridView.Columns(StringTable2.GetString(17178))
             End With
-            Dim Cp As Integer = dgv.GroupSummary.Add(gs)
+            Dim Cp As Integer = InvCopiesGridView.GroupSummary.Add(gs)
 
             gs1 = New GridGroupSummaryItem
             gs1.FieldName = StringTable2.GetString(18436)
             gs1.SummaryType = CType(ResourceReader.ReadInt32(78496), SummaryItemType)
             gs1.DisplayFormat = StringTable2.GetString(139318)
-            gs1.ShowInGroupColumnFooter = dgv.Columns(StringTable2.GetString(18436))
-            Dim Cp1 As Integer = dgv.GroupSummary.Add(gs1)
+            gs1.ShowInGroupColumnFooter = InvCopiesGridView.Columns(StringTable2.GetString(18436))
+            Dim Cp1 As Integer = InvCopiesGridView.GroupSummary.Add(gs1)
 
             gs2 = New GridGroupSummaryItem
             With gs2
                 .FieldName = StringTable2.GetString(27700)
                 .SummaryType = CType(ResourceReader.ReadInt32(78500), SummaryItemType)
                 .DisplayFormat = StringTable2.GetString(139273)
-                .ShowInGroupColumnFooter = dgv.Columns(StringTable2.GetString(27700))
+                .ShowInGroupColumnFooter = InvCopiesGridView.Columns(StringTable2.GetString(27700))
             End With
-            Dim Cp2 As Integer = dgv.GroupSummary.Add(gs2)
+            Dim Cp2 As Integer = InvCopiesGridView.GroupSummary.Add(gs2)
         End If
     End Sub
 
@@ -101,16 +101,16 @@ Partial Public Class frmInvoiceMain
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
 
-        txtSearch.Text = ""
-        txtSearch.Focus()
-        lblRecordCount.Text = StringTable2.GetString(29531) & CStr(copyCount) & StringTable2.GetString(29550)
+        txtCopiesFilter.Text = ""
+        txtCopiesFilter.Focus()
+        lblCopiesCount.Text = StringTable2.GetString(29531) & CStr(copyCount) & StringTable2.GetString(29550)
         ' This is set after the label text changes, so the panel is placed using the label's
         ' current width.
-        lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + ResourceReader.ReadInt32(78556)
-        dgv.OptionsSelection.EnableAppearanceFocusedCell = ResourceReader.ReadInt32(78560) <> 0
-        btnPrint.Enabled = ResourceReader.ReadInt32(78564) <> 0
-        btnPrint.Enabled = ResourceReader.ReadInt32(78568) <> 0
-        btnSend.Enabled = ResourceReader.ReadInt32(78572) <> 0
+        pnlCopiesInfo.Left = lblCopiesCount.Left + lblCopiesCount.Width + ResourceReader.ReadInt32(78556)
+        InvCopiesGridView.OptionsSelection.EnableAppearanceFocusedCell = ResourceReader.ReadInt32(78560) <> 0
+        btnPrintCopies.Enabled = ResourceReader.ReadInt32(78564) <> 0
+        btnPrintCopies.Enabled = ResourceReader.ReadInt32(78568) <> 0
+        btnSendCopies.Enabled = ResourceReader.ReadInt32(78572) <> 0
         Return _invoiceTable
     End Function
 

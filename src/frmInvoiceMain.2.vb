@@ -16,8 +16,8 @@ Partial Public Class frmInvoiceMain
         If DatabaseModule.IsUpdating Then
             ' DatabaseModule.LongValue is read here, before the assignment below overwrites it, so
             ' the table is built from the value left by the earlier change.
-            GridBinder.Attach(DataGridsm, BuildInvoiceTable(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
-            Call InitializeInvoiceGrid2()
+            GridBinder.Attach(DataGridsm, BuildInvoiceTable2(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
+            Call InitializeInvoiceGrid()
             SlotHolder023.Attach(Me)
         End If
         DatabaseModule.LongValue = ConstantTable.ReadInt32(74928)
@@ -27,8 +27,8 @@ Partial Public Class frmInvoiceMain
     End Sub
 
     Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Call SlotHolder062.Invoke(Me)
-        Call XericHolder.Invoke(Me)
+        Call CheckUpdate_Bill(Me)
+        Call unSelectToolMain(Me)
     End Sub
 
     Private Sub OnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -40,11 +40,11 @@ Partial Public Class frmInvoiceMain
             Case ConstantTable.ReadInt32(74944)
                 Call LoadInvoiceData(sender, e)
             Case ConstantTable.ReadInt32(74948)
-                Call SaveInvoice2(sender, e)
+                Call SaveInvoice(sender, e)
             Case ConstantTable.ReadInt32(74952)
                 StockTracker2.Attach(e, ConstantTable.ReadInt32(74956) <> 0)
             Case ConstantTable.ReadInt32(74960)
-                Call SaveAndOpenExportedFile(sender, e)
+                Call HandleSaveClick(sender, e)
             Case ConstantTable.ReadInt32(74964)
                 FormCloser.Attach(Me)
         End Select
@@ -63,11 +63,11 @@ Partial Public Class frmInvoiceMain
         DimensionHolder.Attach(Me, CType(ConstantTable.ReadInt32(74996), System.Windows.Forms.FormBorderStyle))
         CurrencyHolder.Attach(Me, StringTable2.GetString(27277))
         DatabaseModule.IsUpdating = ConstantTable.ReadInt32(75000) <> 0
-        ModuleHolder.Attach(txtSearch, "")
-        AddressHolder.Attach(chkSearchProduct, CompanyHolder.Attach(txtSearch) + InstanceHolder021.Attach(txtSearch) + ConstantTable.ReadInt32(75004))
-        Holder043.Attach(txtSearch)
-        Call InitializeInvoiceGrid2()
-        DiscountRule.Attach(LabelX1, YearEndHolder.Run())
+        ModuleHolder.Attach(SearchDateControl, "")
+        AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(SearchDateControl) + InstanceHolder021.Attach(SearchDateControl) + ConstantTable.ReadInt32(75004))
+        Holder043.Attach(FirstInputControl)
+        Call InitializeInvoiceGrid()
+        DiscountRule.Attach(InvoiceDateControl, YearEndHolder.Run())
     End Sub
 
 #End Region

@@ -32,25 +32,25 @@ Partial Public Class frmInvoiceMain
                     SelfHolder042.Execute(Holder045.Invoke(txtSearch)) & StringTable2.GetString(28909) &
                     SelfHolder042.Execute(Holder045.Invoke(txtSearch)) & StringTable2.GetString(28968) &
                     SelfHolder042.Execute(Holder045.Invoke(txtSearch)) & StringTable2.GetString(103843) &
-                    SelfHolder007.Execute(RecordStore.Defaults.MasterCompanyId) & StringTable2.GetString(103938)
+                    SelfHolder007.Execute(RecordStore.Defaults.Current) & StringTable2.GetString(103938)
             Else
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(29242) &
                     SlotHolder009.Execute(CustomType) & StringTable2.GetString(104031) &
-                    SelfHolder007.Execute(RecordStore.Defaults.MasterCompanyId) & StringTable2.GetString(104120)
+                    SelfHolder007.Execute(RecordStore.Defaults.Current) & StringTable2.GetString(104120)
             End If
         Else
-            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(104209) & SelfHolder007.Execute(RecordStore.Defaults.MasterCompanyId) & StringTable2.GetString(104120)
+            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(104209) & SelfHolder007.Execute(RecordStore.Defaults.Current) & StringTable2.GetString(104120)
         End If
         Try
             If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(75156) Then Holder081.Invoke(DatabaseModule.Connection)
-            lngRecordCount = IngredientHolder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), DataGridsm)
+            lngRecordCount = IngredientHolder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), txtDetail)
             If If(lngRecordCount = ResourceReader.ReadInt32(75160), 1, 0) = ResourceReader.ReadInt32(75164) Then
                 ModuleHolder.Invoke(lblRecordCount, StringTable2.GetString(29531) & SlotHolder026.Execute(lngRecordCount, StringTable2.GetString(35940)) & StringTable2.GetString(35949))
             Else
                 ModuleHolder.Invoke(lblRecordCount, StringTable2.GetString(35966))
             End If
             AddressHolder.Invoke(lblInfo, CompanyHolder.Invoke(lblRecordCount) + CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(75168))
-            objMainView = dgv
+            objMainView = txtDetail_DetailGrid
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75172)), StringTable2.GetString(27322))
             ReceiptPrinter2.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75176)), CBool(ResourceReader.ReadInt32(75180)))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75184)), StringTable2.GetString(27341))
@@ -74,14 +74,14 @@ Partial Public Class frmInvoiceMain
             For intIndex = ResourceReader.ReadInt32(75288) To ResourceReader.ReadInt32(75300) Step ResourceReader.ReadInt32(75296)
                 ReceiptPrinter2.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), intIndex), CBool(ResourceReader.ReadInt32(75292)))
             Next
-            GridViewInfo = GridViewDirectCaster.CastToGridView(Holder32.Invoke(DataGridsm))
+            GridViewInfo = GridViewDirectCaster.CastToGridView(Holder32.Invoke(txtDetail))
             objDetailView = GridViewInfo
             DeliveryRoutes.Invoke(DepartmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75304)))
             Holder006.Invoke(ProtectedSelfHolder123.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75308)))
             SupplierHolder.Invoke(AppointmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75312)))
             TableOrders.Invoke(AppointmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75316)))
             objDetailView = GridHolder4.Grid
-            objChildView = dgv
+            objChildView = txtDetail_DetailGrid
             AutoWidthSetter.Invoke(objChildView, ResourceReader.ReadInt32(75320))
             ImportReader.Invoke(objChildView, ResourceReader.ReadInt32(75324))
             WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75328)))
@@ -97,23 +97,23 @@ Partial Public Class frmInvoiceMain
             objChildView = GridHolder4.Grid
             objMainView = GridHolder4.Grid
         Catch objErr As Exception
-            MsgBox(ConsignmentHolder.Invoke(objErr), CType(ResourceReader.ReadInt32(75368), MsgBoxStyle), PayloadHolder.Payload)
+            MsgBox(ExceptionMessage.Invoke(objErr), CType(ResourceReader.ReadInt32(75368), MsgBoxStyle), PayloadHolder.Payload)
         End Try
         SlotHolder075.Invoke(txtSearch, "")
         Holder043.Invoke(txtSearch)
-        GridRefresher.Invoke(dgv)
-        CostCenters.Invoke(QuantityRounder.Invoke(dgv))
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(dgv), CBool(ResourceReader.ReadInt32(75372)))
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(dgv), CType(ResourceReader.ReadInt32(75376), GroupFooterShowMode))
+        GridRefresher.Invoke(txtDetail_DetailGrid)
+        CostCenters.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid))
+        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(txtDetail_DetailGrid), CBool(ResourceReader.ReadInt32(75372)))
+        Holder055.Invoke(ProtectedSelfHolder123.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75376), GroupFooterShowMode))
         colSummary1 = SharedHolder129.Execute()
-        colSummary1 = CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(27584))
+        colSummary1 = CypressHolder.Invoke(UnitHolder.Invoke(txtDetail_DetailGrid), StringTable2.GetString(27584))
         SummaryTypeSetter.Invoke(Holder003.Invoke(colSummary1), CType(ResourceReader.ReadInt32(75380), SummaryItemType))
         ScheduleHolder.Invoke(Holder003.Invoke(colSummary1), StringTable2.GetString(31518))
-        WatermarkHolder.Invoke(QuantityRounder.Invoke(dgv), CType(ResourceReader.ReadInt32(75384), SummaryItemType), StringTable2.GetString(27584))
+        WatermarkHolder.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75384), SummaryItemType), StringTable2.GetString(27584))
         colSummary2 = SharedHolder129.Execute()
-        colSummary2 = CypressHolder.Invoke(UnitHolder.Invoke(dgv), StringTable2.GetString(55459))
+        colSummary2 = CypressHolder.Invoke(UnitHolder.Invoke(txtDetail_DetailGrid), StringTable2.GetString(55459))
         SummaryTypeSetter.Invoke(Holder003.Invoke(colSummary2), CType(ResourceReader.ReadInt32(75388), SummaryItemType))
         ScheduleHolder.Invoke(Holder003.Invoke(colSummary2), StringTable2.GetString(31559))
-        WatermarkHolder.Invoke(QuantityRounder.Invoke(dgv), CType(ResourceReader.ReadInt32(75392), SummaryItemType), StringTable2.GetString(55459))
+        WatermarkHolder.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75392), SummaryItemType), StringTable2.GetString(55459))
     End Sub
 End Class

@@ -16,40 +16,40 @@ Partial Public Class frmInvoiceMain
     Private Sub ConfigureGridColumns()
         ' Any nonzero stored value turns this on; only 0 turns it off. The same rule holds for
         ' every "<> 0" read below.
-        dgv.OptionsSelection.MultiSelect = ResourceReader.ReadInt32(75616) <> 0
-        dgv.OptionsSelection.MultiSelectMode = CType(ResourceReader.ReadInt32(75620), GridMultiSelectMode)
-        dgv.OptionsSelection.EnableAppearanceHotTrackedRow = CType(ResourceReader.ReadInt32(75624), DefaultBoolean)
+        gvParts.OptionsSelection.MultiSelect = ResourceReader.ReadInt32(75616) <> 0
+        gvParts.OptionsSelection.MultiSelectMode = CType(ResourceReader.ReadInt32(75620), GridMultiSelectMode)
+        gvParts.OptionsSelection.EnableAppearanceHotTrackedRow = CType(ResourceReader.ReadInt32(75624), DefaultBoolean)
 
         Dim pcol As GridColumn = New GridColumn()
         ' Clearing first means a second call rebuilds the columns instead of adding duplicates
         ' alongside the old ones.
-        dgv.Columns.Clear()
+        gvParts.Columns.Clear()
 
-        pcol = dgv.Columns.AddField(StringTable2.GetString(27322))
+        pcol = gvParts.Columns.AddField(StringTable2.GetString(27322))
         pcol.Caption = StringTable2.GetString(27322)
         pcol.UnboundType = CType(ResourceReader.ReadInt32(75628), UnboundColumnType)
-        Dim partsNoIndex As Integer = dgv.Columns.IndexOf(pcol)
+        Dim partsNoIndex As Integer = gvParts.Columns.IndexOf(pcol)
         pcol.Visible = ResourceReader.ReadInt32(75632) <> 0
 
-        pcol = dgv.Columns.AddField(StringTable2.GetString(17092))
+        pcol = gvParts.Columns.AddField(StringTable2.GetString(17092))
         pcol.FieldName = StringTable2.GetString(17092)
         pcol.Caption = StringTable2.GetString(27379)
         pcol.UnboundType = CType(ResourceReader.ReadInt32(75636), UnboundColumnType)
         pcol.Visible = ResourceReader.ReadInt32(75640) <> 0
 
-        pcol = dgv.Columns.AddField(StringTable2.GetString(27406))
+        pcol = gvParts.Columns.AddField(StringTable2.GetString(27406))
         pcol.FieldName = StringTable2.GetString(27406)
         pcol.Caption = StringTable2.GetString(27431)
         pcol.UnboundType = CType(ResourceReader.ReadInt32(75644), UnboundColumnType)
         pcol.Visible = ResourceReader.ReadInt32(75648) <> 0
 
-        pcol = dgv.Columns.AddField(StringTable2.GetString(9004))
+        pcol = gvParts.Columns.AddField(StringTable2.GetString(9004))
         pcol.Caption = StringTable2.GetString(9004)
         pcol.Caption = StringTable2.GetString(9357)
         pcol.UnboundType = CType(ResourceReader.ReadInt32(75652), UnboundColumnType)
         pcol.Visible = ResourceReader.ReadInt32(75656) <> 0
 
-        pcol = dgv.Columns.AddField(StringTable2.GetString(9027))
+        pcol = gvParts.Columns.AddField(StringTable2.GetString(9027))
         With pcol
             .Caption = StringTable2.GetString(27638)
             .UnboundType = CType(ResourceReader.ReadInt32(75660), UnboundColumnType)
@@ -59,11 +59,11 @@ Partial Public Class frmInvoiceMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75668), HorzAlignment)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75672), HorzAlignment)
-            Dim priceIndex As Integer = dgv.Columns.IndexOf(pcol)
+            Dim priceIndex As Integer = gvParts.Columns.IndexOf(pcol)
             pcol.Visible = ResourceReader.ReadInt32(75676) <> 0
         End With
 
-        pcol = dgv.Columns.AddField(StringTable2.GetString(18436))
+        pcol = gvParts.Columns.AddField(StringTable2.GetString(18436))
         With pcol
             .Caption = StringTable2.GetString(18567)
             .UnboundType = CType(ResourceReader.ReadInt32(75680), UnboundColumnType)
@@ -71,11 +71,11 @@ Partial Public Class frmInvoiceMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75688), HorzAlignment)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75692), HorzAlignment)
-            Dim discountIndex As Integer = dgv.Columns.IndexOf(pcol)
+            Dim discountIndex As Integer = gvParts.Columns.IndexOf(pcol)
             pcol.Visible = ResourceReader.ReadInt32(75696) <> 0
         End With
 
-        pcol = dgv.Columns.AddField(StringTable2.GetString(27700))
+        pcol = gvParts.Columns.AddField(StringTable2.GetString(27700))
         With pcol
             .Caption = StringTable2.GetString(13209)
             .UnboundType = CType(ResourceReader.ReadInt32(75700), UnboundColumnType)
@@ -88,7 +88,7 @@ Partial Public Class frmInvoiceMain
 
         ' This field name must stay equal to the one looked up for sorting further down. If that
         ' lookup finds no column, it yields Nothing and setting SortOrder throws.
-        pcol = dgv.Columns.AddField(StringTable2.GetString(17178))
+        pcol = gvParts.Columns.AddField(StringTable2.GetString(17178))
         pcol.Caption = StringTable2.GetString(12823)
         pcol.UnboundType = CType(ResourceReader.ReadInt32(75720), UnboundColumnType)
         pcol.AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75724), HorzAlignment)
@@ -96,7 +96,7 @@ Partial Public Class frmInvoiceMain
         pcol.Visible = ResourceReader.ReadInt32(75732) <> 0
 
         ' DirectCast throws InvalidCastException if the control's main view is not a GridView.
-        Dim partsView As GridView = DirectCast(DataGridsm.MainView, GridView)
+        Dim partsView As GridView = DirectCast(gcParts.MainView, GridView)
         With partsView
             .OptionsBehavior.Editable = ResourceReader.ReadInt32(75736) <> 0
             .OptionsView.ShowGroupPanel = ResourceReader.ReadInt32(75740) <> 0
@@ -104,7 +104,7 @@ Partial Public Class frmInvoiceMain
             .OptionsCustomization.AllowFilter = ResourceReader.ReadInt32(75748) <> 0
         End With
 
-        With dgv
+        With gvParts
             ' This runs only after every column is added, because the indexer looks the column up
             ' by field name.
             .Columns(StringTable2.GetString(17178)).SortOrder = CType(ResourceReader.ReadInt32(75752), ColumnSortOrder)

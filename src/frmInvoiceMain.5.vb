@@ -54,10 +54,10 @@ Partial Public Class frmInvoiceMain
         Dim focused As Boolean = txtSearch.Focus()
         lblRecordCount.Text = "" & CStr(recordCount) & ""
         lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 5
-        dgv.OptionsBehavior.Editable = False
+        tlInvoiceList.OptionsBehavior.Editable = False
         btnEdit.Enabled = True
         btnEdit.Enabled = True
-        btnRemove.Enabled = True
+        btnDelete.Enabled = True
 
         Return _invoiceTable
     End Function

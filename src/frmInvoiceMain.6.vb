@@ -15,9 +15,9 @@ Partial Class frmInvoiceMain
         ' Any other mode runs the base query unfiltered.
         Select Case mode
             Case 0
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & CStr(RecordStore.Defaults.MasterCompanyId) & StringTable2.GetString(33667) & StringDateHelpers.FormatDateLong(DatabaseModule.StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(DatabaseModule.EndTime) & StringTable2.GetString(134336)
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & CStr(RecordStore.Product.CompanyCode) & StringTable2.GetString(33667) & ToSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & ToSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(134336)
             Case 1
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & CStr(RecordStore.Defaults.MasterCompanyId) & StringTable2.GetString(33667) & StringDateHelpers.FormatDateLong(DatabaseModule.StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(DatabaseModule.EndTime) & StringTable2.GetString(134417)
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & CStr(RecordStore.Product.CompanyCode) & StringTable2.GetString(33667) & ToSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & ToSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(134417)
         End Select
 
         Try
@@ -48,7 +48,7 @@ Partial Class frmInvoiceMain
             lblRecordCount.Text = StringTable2.GetString(29531) & CStr(recordCount) & StringTable2.GetString(29550)
             ' The unit label sits right of the count label, so it must be placed after the count
             ' text is set.
-            lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + ResourceReader.ReadInt32(76340)
+            lblRecordUnit.Left = lblRecordCount.Left + lblRecordCount.Width + ResourceReader.ReadInt32(76340)
             DatabaseModule.Reader.Close()
             DatabaseModule.Command.Dispose()
         Catch ex As Exception
@@ -57,34 +57,34 @@ Partial Class frmInvoiceMain
         ' This runs whether or not the load succeeded.
         txtSearch.Text = ""
         txtSearch.Focus()
-        dgv.OptionsBehavior.Editable = ResourceReader.ReadInt32(76352) <> 0
-        chkPaid.Checked = ResourceReader.ReadInt32(76356) <> 0
-        ChkGroupMode.Checked = ResourceReader.ReadInt32(76360) <> 0
+        GridView21.OptionsBehavior.Editable = ResourceReader.ReadInt32(76352) <> 0
+        chk1.Checked = ResourceReader.ReadInt32(76356) <> 0
+        chk2.Checked = ResourceReader.ReadInt32(76360) <> 0
         Return _invoiceTable
     End Function
 
     Sub GroupAllData()
         ' Clearing first keeps repeated calls from stacking duplicate group summaries.
-        dgv.ClearGrouping()
-        dgv.GroupSummary.Clear()
-        dgv.OptionsView.ShowFooter = ResourceReader.ReadInt32(76364) <> 0
-        dgv.OptionsView.GroupFooterShowMode = CType(ResourceReader.ReadInt32(76368), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode)
+        GridView21.ClearGrouping()
+        GridView21.GroupSummary.Clear()
+        GridView21.OptionsView.ShowFooter = ResourceReader.ReadInt32(76364) <> 0
+        GridView21.OptionsView.GroupFooterShowMode = CType(ResourceReader.ReadInt32(76368), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode)
 
         'Net Amt
         Dim gc As New DevExpress.XtraGrid.Columns.GridColumn
         ' ColumnByFieldName returns Nothing if the grid has no NETAMT column, and the next line
         ' then throws.
-        gc = dgv.Columns.ColumnByFieldName("NETAMT")
+        gc = GridView21.Columns.ColumnByFieldName("NETAMT")
         gc.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         ' Two decimals with group separators, e.g. 1234.5 shows as "1,234.50" in en-US.
         gc.SummaryItem.DisplayFormat = "{0:n2}"
-        dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, "NETAMT")
+        GridView21.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, "NETAMT")
 
         'VAT Amount
         gc = New DevExpress.XtraGrid.Columns.GridColumn
-        gc = dgv.Columns.ColumnByFieldName("TAXAMT")
+        gc = GridView21.Columns.ColumnByFieldName("TAXAMT")
         gc.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         gc.SummaryItem.DisplayFormat = "{0:n2}"
-        dgv.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, "TAXAMT")
+        GridView21.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, "TAXAMT")
     End Sub
 End Class

@@ -11,21 +11,21 @@ Partial Public Class frmInvoiceMain
     ''' </summary>
     Public Sub GroupAllDataProduct()
 
-      Support.GridRefresher.Invoke(dgv)
+      Support.GridRefresher.Invoke(GrdView)
 
-      Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(dgv))
+      Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(GrdView))
 
       ' The integer is cast straight to GroupFooterShowMode, so a stored value outside that enum
       ' is not caught here.
-      Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(dgv), Support.ResourceReader.ReadInt32(76388) <> 0)
+      Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76388) <> 0)
 
-      Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76392), GroupFooterShowMode))
+      Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76392), GroupFooterShowMode))
 
       Dim colTotalExclCurTax As DevExpress.XtraGrid.Columns.GridColumn
 
       Dim colTotalInclTax As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
 
-      colTotalInclTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(dgv), Support.StringTable2.GetString(18436))
+      colTotalInclTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(18436))
 
       ' The group summary added below uses the same field name as this column, so a field change
       ' must be made in both places.
@@ -33,29 +33,29 @@ Partial Public Class frmInvoiceMain
 
       Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colTotalInclTax), Support.StringTable2.GetString(31600))
 
-      Dim sumTotalInclTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
+      Dim sumTotalInclTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
 
       colTotalExclCurTax = Support.SharedHolder129.Run()
 
-      colTotalExclCurTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(dgv), Support.StringTable2.GetString(27700))
+      colTotalExclCurTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27700))
 
       Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colTotalExclCurTax), CType(Support.ResourceReader.ReadInt32(76404), DevExpress.Data.SummaryItemType))
 
       Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colTotalExclCurTax), Support.StringTable2.GetString(31518))
 
-      Dim sumTotalExclCurTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
+      Dim sumTotalExclCurTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
 
       Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
 
       ' The non-credit tax column gets the same field, summary and format in both layouts; keep
       ' GroupAllDataTax in step.
-      colNonCreditTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(dgv), Support.StringTable2.GetString(17092))
+      colNonCreditTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(17092))
 
       Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colNonCreditTax), CType(Support.ResourceReader.ReadInt32(76412), DevExpress.Data.SummaryItemType))
 
       Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
-      Dim sumNonCreditTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
+      Dim sumNonCreditTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
       End Sub
 
@@ -64,55 +64,55 @@ Partial Public Class frmInvoiceMain
     ''' </summary>
     Public Sub GroupAllDataTax()
 
-      Support.GridRefresher.Invoke(dgv)
+      Support.GridRefresher.Invoke(GrdView)
 
-      Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(dgv))
+      Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(GrdView))
 
-        Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(dgv), Support.ResourceReader.ReadInt32(76420) <> 0)
+        Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76420) <> 0)
 
-        Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76424), GroupFooterShowMode))
+        Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76424), GroupFooterShowMode))
 
         Dim colTotal As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
 
-        colTotal = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(dgv), Support.StringTable2.GetString(27584))
+        colTotal = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27584))
 
         Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colTotal), CType(Support.ResourceReader.ReadInt32(76428), DevExpress.Data.SummaryItemType))
 
         Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colTotal), Support.StringTable2.GetString(31518))
 
-        Dim sumTotal As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
+        Dim sumTotal As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
 
         Dim colTax As DevExpress.XtraGrid.Columns.GridColumn
 
         Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
 
-        colNonCreditTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(dgv), Support.StringTable2.GetString(17092))
+        colNonCreditTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(17092))
 
         Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colNonCreditTax), CType(Support.ResourceReader.ReadInt32(76436), DevExpress.Data.SummaryItemType))
 
         Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
-        Dim sumNonCreditTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
+        Dim sumNonCreditTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
         Dim colCurTax As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
 
-        colCurTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(dgv), Support.StringTable2.GetString(32714))
+        colCurTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(32714))
 
         Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colCurTax), CType(Support.ResourceReader.ReadInt32(76444), DevExpress.Data.SummaryItemType))
 
         Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colCurTax), Support.StringTable2.GetString(31518))
 
-        Dim sumCurTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
+        Dim sumCurTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
 
         colTax = Support.SharedHolder129.Run()
 
-        colTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(dgv), Support.StringTable2.GetString(134567))
+        colTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(134567))
 
         Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colTax), CType(Support.ResourceReader.ReadInt32(76452), DevExpress.Data.SummaryItemType))
 
         Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colTax), Support.StringTable2.GetString(31518))
 
-        Dim sumTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(dgv), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
+        Dim sumTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
 
     End Sub
 
@@ -128,12 +128,12 @@ Partial Public Class frmInvoiceMain
         ' An existing frmInvoiceDetail is reused and only its one flag is set; a new one also gets
         ' its host form and dock style.
         If DirectCast(Support.ReminderQueue.Run(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
-            Dim frmDetail As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
+            Dim frmDetail As frmInvoiceDetail = Support.ReportContext.ActiveDocument.DetailForm
             Support.ServiceChargeHolder.Invoke(frmDetail, Support.ResourceReader.ReadInt32(76460) <> 0)
             frmDetail = Support.InvoiceDetailFormHolder.Form
         Else
-            Dim frmDetailNew As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
-            Support.AboutBox.Invoke(frmDetailNew, Support.ReportContext.ActiveDocument.MainWindow)
+            Dim frmDetailNew As frmInvoiceDetail = Support.ReportContext.ActiveDocument.DetailForm
+            Support.AboutBox.Invoke(frmDetailNew, Support.ReportContext.ActiveDocument.HostForm)
             Support.ServiceChargeHolder.Invoke(frmDetailNew, Support.ResourceReader.ReadInt32(76464) <> 0)
             Support.TerminalLock.Invoke(frmDetailNew, CType(Support.ResourceReader.ReadInt32(76468), System.Windows.Forms.DockStyle))
             Support.HotelHolder.Invoke(frmDetailNew)
@@ -176,11 +176,11 @@ Partial Public Class frmInvoiceMain
             If If(Support.BoolConverter.Invoke(ChkGroupMode), 1, 0) = Support.ResourceReader.ReadInt32(76496) Then
                 ' Each table is bound before its own column setup runs, so the setup works on the
                 ' columns of the new table; keep each pair together.
-                Support.GridBinder.Invoke(DataGridsm, BuildInvoiceTable(Support.ResourceReader.ReadInt32(76500) <> 0, Support.ResourceReader.ReadInt32(76504)))
-                InitializeInvoiceGrid2()
+                Support.GridBinder.Invoke(GrdInvoices, BuildInvoiceTable2(Support.ResourceReader.ReadInt32(76500) <> 0, Support.ResourceReader.ReadInt32(76504)))
+                InitializeInvoiceGrid()
                 Support.SlotHolder023.Invoke(Me)
             Else
-                Support.GridBinder.Invoke(DataGridsm, BuildInvoiceTable(Support.ResourceReader.ReadInt32(76508) <> 0, Support.ResourceReader.ReadInt32(76512)))
+                Support.GridBinder.Invoke(GrdInvoices, BuildInvoiceTable(Support.ResourceReader.ReadInt32(76508) <> 0, Support.ResourceReader.ReadInt32(76512)))
                 ConfigureGridColumns()
                 Support.LayoutHolder.Invoke(Me)
             End If
@@ -197,13 +197,13 @@ Partial Public Class frmInvoiceMain
     ''' </summary>
     Private Sub LoadInvoiceData(sender As Object, e As EventArgs) Handles btnEdit.Click, dgv.DoubleClick
         ' When the grid test matches the stored value, nothing is read and no flag changes.
-        Dim skip As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(DataGridsm))) = Support.ResourceReader.ReadInt32(76524)
+        Dim skip As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76524)
         If skip Then
         Else
             Try
-                ' The value is read from a dgv cell found by column name and stays in
+                ' The value is read from a GrdView cell found by column name and stays in
                 ' _cachedTicks after the handler ends.
-                _cachedTicks = Support.Holder23.Run(Support.SelfHolder134.Invoke(Support.CriteriaBuilder.Invoke(dgv, Support.ProtectedSelfHolder041.Invoke(dgv), Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(dgv), Support.StringTable2.GetString(27322)))))
+                _cachedTicks = Support.Holder23.Run(Support.SelfHolder134.Invoke(Support.CriteriaBuilder.Invoke(GrdView, Support.ProtectedSelfHolder041.Invoke(GrdView), Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27322)))))
                 ' The plain Or evaluates both tests, so Holder011 always sees _cachedTicks; either
                 ' test being true ends the handler before any flag is written.
                 skip = Support.Holder011.Run(_cachedTicks) Or If(_cachedTicks > Support.ResourceReader.ReadInt32(76528), 1, 0) = Support.ResourceReader.ReadInt32(76532)
@@ -213,7 +213,7 @@ Partial Public Class frmInvoiceMain
                 Support.DatabaseModule.IsExported = Support.ResourceReader.ReadInt32(76536) <> 0
                 ' The same grid test as at the start runs again after IsExported is written; if it
                 ' matches now, the handler exits with IsExported already changed.
-                skip = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(DataGridsm))) = Support.ResourceReader.ReadInt32(76540)
+                skip = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76540)
                 If skip Then
                     Exit Sub
                 End If

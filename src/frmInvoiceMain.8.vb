@@ -30,33 +30,33 @@ Partial Public Class frmInvoiceMain
 
         ' Clearing first lets this method run more than once without adding the columns twice. The
         ' lookup by field name further down finds only columns added after this point.
-        dgv.Columns.Clear()
+        GridViewInvoice.Columns.Clear()
 
-        col = dgv.Columns.AddField(StringTable2.GetString(27322))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(27322))
         col.Caption = StringTable2.GetString(27322)
         ' The integer is cast straight to the enum with no range check. If the value is anything
         ' other than Bound, the grid treats the column as unbound and does not fill it from the
         ' data source.
         col.UnboundType = CType(ResourceReader.ReadInt32(77120), DevExpress.Data.UnboundColumnType)
-        Dim colIndex As Integer = dgv.Columns.IndexOf(col)
+        Dim colIndex As Integer = GridViewInvoice.Columns.IndexOf(col)
         ' Each visibility flag is read as an integer where any nonzero value means visible, so 0
         ' hides the column and 1 or -1 shows it.
         col.Visible = ResourceReader.ReadInt32(77124) <> 0
 
-        col = dgv.Columns.AddField(StringTable2.GetString(27341))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(27341))
         col.Caption = StringTable2.GetString(27360)
         col.UnboundType = CType(ResourceReader.ReadInt32(77128), DevExpress.Data.UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(77132) <> 0
 
         ' Name is set to the same key as the field name, so the column can be found under either
         ' one.
-        col = dgv.Columns.AddField(StringTable2.GetString(17092))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(17092))
         col.Name = StringTable2.GetString(17092)
         col.Caption = StringTable2.GetString(27379)
         col.UnboundType = CType(ResourceReader.ReadInt32(77136), DevExpress.Data.UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(77140) <> 0
 
-        col = dgv.Columns.AddField(StringTable2.GetString(17178))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(17178))
         col.Caption = StringTable2.GetString(12823)
         col.UnboundType = CType(ResourceReader.ReadInt32(77144), DevExpress.Data.UnboundColumnType)
         ' Cell and header alignment are read separately, so a header can line up differently from
@@ -65,25 +65,25 @@ Partial Public Class frmInvoiceMain
         col.AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(77152), DevExpress.Utils.HorzAlignment)
         col.Visible = ResourceReader.ReadInt32(77156) <> 0
 
-        col = dgv.Columns.AddField(StringTable2.GetString(27406))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(27406))
         col.Name = StringTable2.GetString(27406)
         col.Caption = StringTable2.GetString(27431)
         col.UnboundType = CType(ResourceReader.ReadInt32(77160), DevExpress.Data.UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(77164) <> 0
 
-        col = dgv.Columns.AddField(StringTable2.GetString(32563))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(32563))
         col.Name = StringTable2.GetString(32563)
         col.Caption = StringTable2.GetString(32590)
         col.UnboundType = CType(ResourceReader.ReadInt32(77168), DevExpress.Data.UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(77172) <> 0
 
-        col = dgv.Columns.AddField(StringTable2.GetString(32635))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(32635))
         col.Name = StringTable2.GetString(32635)
         col.Caption = StringTable2.GetString(12258)
         col.UnboundType = CType(ResourceReader.ReadInt32(77176), DevExpress.Data.UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(77180) <> 0
 
-        col = dgv.Columns.AddField(StringTable2.GetString(134567))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(134567))
         With col
             .Caption = StringTable2.GetString(32685)
             .UnboundType = CType(ResourceReader.ReadInt32(77184), DevExpress.Data.UnboundColumnType)
@@ -96,7 +96,7 @@ Partial Public Class frmInvoiceMain
             col.Visible = ResourceReader.ReadInt32(77200) <> 0
         End With
 
-        col = dgv.Columns.AddField(StringTable2.GetString(32714))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(32714))
         With col
             .Caption = StringTable2.GetString(32731)
             .UnboundType = CType(ResourceReader.ReadInt32(77204), DevExpress.Data.UnboundColumnType)
@@ -107,7 +107,7 @@ Partial Public Class frmInvoiceMain
             col.Visible = ResourceReader.ReadInt32(77220) <> 0
         End With
 
-        col = dgv.Columns.AddField(StringTable2.GetString(27584))
+        col = GridViewInvoice.Columns.AddField(StringTable2.GetString(27584))
         With col
             .Caption = StringTable2.GetString(101116)
             .UnboundType = CType(ResourceReader.ReadInt32(77224), DevExpress.Data.UnboundColumnType)
@@ -119,8 +119,8 @@ Partial Public Class frmInvoiceMain
         End With
 
         ' DirectCast throws if the grid's main view is not a GridView. These four options go to
-        ' the main view, and the block below goes to dgv.
-        view = DirectCast(DataGridsm.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        ' the main view, and the block below goes to GridViewInvoice.
+        view = DirectCast(Grid_Invoice.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
         With view
             .OptionsBehavior.Editable = ResourceReader.ReadInt32(77244) <> 0
             .OptionsView.ShowGroupPanel = ResourceReader.ReadInt32(77248) <> 0
@@ -128,7 +128,7 @@ Partial Public Class frmInvoiceMain
             .OptionsCustomization.AllowGroup = ResourceReader.ReadInt32(77256) <> 0
         End With
 
-        With dgv
+        With GridViewInvoice
             .RowHeight = ResourceReader.ReadInt32(77260)
             .ColumnPanelRowHeight = ResourceReader.ReadInt32(77264)
             ' This finds the column that was added with the same field-name key. If that column is

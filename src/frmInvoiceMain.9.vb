@@ -19,9 +19,9 @@ Partial Public Class frmInvoiceMain
 		Dim b As Long
 		Select Case mode
 			Case 0
-				DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & RecordStore.Defaults.MasterCompanyId.ToString() & StringTable2.GetString(33667) & StringDateHelpers.FormatDateLong(DatabaseModule.StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(DatabaseModule.EndTime) & StringTable2.GetString(29799)
+				DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & RecordStore.Defaults.ProductCode.ToString() & StringTable2.GetString(33667) & FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(29799)
 			Case 1
-				DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & RecordStore.Defaults.MasterCompanyId.ToString() & StringTable2.GetString(33667) & StringDateHelpers.FormatDateLong(DatabaseModule.StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(DatabaseModule.EndTime) & StringTable2.GetString(137617)
+				DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & RecordStore.Defaults.ProductCode.ToString() & StringTable2.GetString(33667) & FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(137617)
 		End Select
 
 		_invoiceTable = New DataTable()
@@ -60,10 +60,10 @@ Partial Public Class frmInvoiceMain
 		lblRecordCount.Text = StringTable2.GetString(29531) & b & StringTable2.GetString(29550)
 		' This must follow the label text change, because the link is placed using the label's
 		' current width.
-		lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + ResourceReader.ReadInt32(77440)
-		dgv.OptionsBehavior.Editable = ResourceReader.ReadInt32(77444) <> 0
+		lnkShowAll.Left = lblRecordCount.Left + lblRecordCount.Width + ResourceReader.ReadInt32(77440)
+		gvInvoices.OptionsBehavior.Editable = ResourceReader.ReadInt32(77444) <> 0
 		btnEdit.Enabled = ResourceReader.ReadInt32(77448) <> 0
-		btnRemove.Enabled = ResourceReader.ReadInt32(77452) <> 0
+		btnDelete.Enabled = ResourceReader.ReadInt32(77452) <> 0
 		Return _invoiceTable
 	End Function
 #End Region

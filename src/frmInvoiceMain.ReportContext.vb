@@ -9,6 +9,40 @@ Partial Friend NotInheritable Class ReportContext
                 Return Global.BelriRia.My.MyProject.Forms.frmInvoiceMain
             End Get
         End Property
+        ''' <summary>
+        ''' The names the invoice list's pieces use for the invoice window (DetailForm), the main window
+        ''' (HostForm) and the message window it shows before it rebuilds its grid (ConfirmDialog,
+        ''' SummaryDialog, DocType: the one that ConfirmPrompt holds).
+        ''' </summary>
+        Friend ReadOnly Property DetailForm As Global.BelriRia.frmInvoiceDetail
+            Get
+                Return InvoiceDetail
+            End Get
+        End Property
+
+        Friend ReadOnly Property HostForm As Global.BelriRia.frmMain
+            Get
+                Return MainWindow
+            End Get
+        End Property
+
+        Friend ReadOnly Property ConfirmDialog As Form
+            Get
+                Return ConfirmPrompt
+            End Get
+        End Property
+
+        Friend ReadOnly Property SummaryDialog As Form
+            Get
+                Return ConfirmPrompt
+            End Get
+        End Property
+
+        Friend ReadOnly Property DocType As Form
+            Get
+                Return ConfirmPrompt
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

@@ -7,6 +7,7 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 Imports System.Data.SqlClient
 Imports BelriRia.Support
+Imports Support
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmInvoiceMain
@@ -66,7 +67,7 @@ Partial Public Class frmInvoiceMain
     ''' Any nonzero value turns this on. It is read once per form instance, before
     ''' InitializeComponent runs, so it does not change while the form is open.
     ''' </summary>
-    Private _featureEnabled As Boolean = Support.ConstantTable.ReadInt32(78848) <> 0
+    Private _featureEnabled As Boolean = ConstantTable.ReadInt32(78848) <> 0
 
     ''' <summary>
     ''' Each form instance builds its own helpers. Field initializers run before
