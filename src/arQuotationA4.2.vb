@@ -49,7 +49,7 @@ Partial Public Class arQuotationA4
     ''' ActiveReports raises this before each record, and the EOF value set here decides whether
     ''' another record is fetched. This handler therefore caps how many detail rows print.
     ''' </summary>
-    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The step added is read from resources rather than fixed here. Integer addition throws
         ' OverflowException under VB's default checked arithmetic.
         _pageNumber = _pageNumber + CInt(Support.ResourceReader.ReadInt32(168352))

@@ -5,7 +5,7 @@ Partial Public Class arQuotationA4
 	''' Runs before printing: sets margins and orientation from stored resource values, picks the
 	''' paper size, then blanks every field.
 	''' </summary>
-	Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 		Dim settings As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
 		settings.Margins.Bottom = CmToInch(Support.ResourceReader.ReadSingle(168364))
 		settings.Margins.Left = Support.ResourceReader.ReadSingle(168368)
@@ -57,7 +57,7 @@ Partial Public Class arQuotationA4
 
 	End Sub
 
-	Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportDetail.Format
 		txtPageNumber.Text = CStr(_pageNumber) & Support.StringTable2.GetString(3425)
 
 		Dim quotation As frmQuotationDetail = Support.ReportContext.ActiveDocument.QuotationDetail

@@ -8,7 +8,7 @@ Partial Public Class arQuotationA4
     ''' or non-numeric text in any source field throws InvalidCastException before the printout is
     ''' filled.
     ''' </summary>
-    Private Sub PopulateQuotationFields(sender As Object, e As System.EventArgs)
+    Private Sub PopulateQuotationFields(sender As Object, e As System.EventArgs) Handles ReportPageFooter.Format
         Dim fQuotationDetail As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
         Me.txtTotalAmount.Text = Format(CDbl(fQuotationDetail.txtNetTotal.Text), StringTable2.GetString(9062))
         Me.txtDiscountAmount.Text = Format(CDbl(fQuotationDetail.txtDiscount.Text), StringTable2.GetString(9062))

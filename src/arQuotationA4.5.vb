@@ -10,7 +10,7 @@ Partial Public Class arQuotationA4
     ''' and document details come from the active quotation form. txtAddress is written in two
     ''' passes: first the postal and phone/fax text, then the optional email/website suffix.
     ''' </summary>
-    Private Sub FillQuotationFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FillQuotationFields(ByVal sender As Object, ByVal e As EventArgs) Handles ReportPageHeader.Format
         Dim phoneFaxText, emailWebText As String
         Dim parts As String()
         Dim frm As frmQuotationDetail

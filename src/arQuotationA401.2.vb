@@ -7,7 +7,7 @@ Partial Public Class arQuotationA401
     ''' <summary>
     ''' Runs once per detail section and fills that section from the grid row at _rowCount.
     ''' </summary>
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As EventArgs) Handles DetailBand.Format
         Dim quotationForm As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
 
         ProtectedSelfHolder040.Execute(txtSerialNo, SelfHolder042.Apply(SharedHolder062.Apply(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.dgvData), _rowCount)), ResourceReader.ReadInt32(171568))))))

@@ -9,7 +9,7 @@ Partial Public Class arQuotationA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
 #Region "Methods"
-    Private Sub FillReportFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FillReportFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageFooterBand.Format
         Dim iTotalisation As Integer
         With frmQuotationDetail
             ' CDbl raises an error on empty or non-numeric screen text, so every amount field must

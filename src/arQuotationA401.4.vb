@@ -16,7 +16,7 @@ Partial Public Class arQuotationA401
     ''' run in a fixed order: phones and webInfo are built before the address, because the address
     ''' text takes in both.
     ''' </summary>
-    Private Sub PopulateQuotationFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PopulateQuotationFields(ByVal sender As Object, ByVal e As EventArgs) Handles PageHeaderBand.Format
         Dim phones, webInfo As String
         Dim parts As String()
         Dim quotationForm As frmQuotationDetail

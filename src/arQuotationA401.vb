@@ -47,7 +47,7 @@ Partial Public Class arQuotationA401
 	''' Runs once per fetched record and adds a step read from resources to _pageIndex. The row cap
 	''' depends on this running total, so this method must not be skipped for any record.
 	''' </summary>
-	Private Sub OnFetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+	Private Sub OnFetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
 		_pageIndex = _pageIndex + Support.ResourceReader.ReadInt32(171528)
 		' Records that push _pageIndex past the limit from RowLimit get one visibility flag and
 		' the rest get another. Both flags are read from resources, so the condition alone does
@@ -59,7 +59,7 @@ Partial Public Class arQuotationA401
 		End If
 	End Sub
 
-	Private Sub OnReportStart(sender As Object, e As System.EventArgs)
+	Private Sub OnReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
 		Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
 		' Four values are applied through the GridHolder result of the same settings object. The
 		' second value is passed as read, while the others first go through

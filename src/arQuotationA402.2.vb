@@ -52,7 +52,7 @@ Partial Public Class arQuotationA402
     ''' Runs once per data row. It advances the row counter and decides the row's visibility from
     ''' the configured line limit.
     ''' </summary>
-    Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' Nothing in this handler resets the counter, so it keeps rising with every fetched row.
         _quotationNo += ConstantTable.GetValue(174812)
         ' The comparison is strict. The row that brings the counter exactly to the limit still
@@ -71,7 +71,7 @@ Partial Public Class arQuotationA402
     ''' Runs before any data is fetched. It applies margins, orientation and paper kind, and then
     ''' empties the report's text fields.
     ''' </summary>
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         Dim c As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
         ' These margin values go through ConvertUnit before being applied.
         FlightHolder.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174824)))

@@ -4,7 +4,7 @@ Partial Public Class arQuotationA402
 
 
 
-    Private Sub PrintDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PrintDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         txtItem.Text = CStr(_quotationNo) & ""
         Dim frm As frmQuotationDetail = frmQuotationDetail
         txtDescription.Text = Trim(CStr(frm.dgvData.Rows(_currentRow).Cells("sDes").Value))

@@ -8,7 +8,7 @@ Partial Public Class arQuotationA402
     ''' Fills the report from the quotation screen that is open. Every amount goes through CDbl, so
     ''' an empty or non-numeric field on the form throws and the report is left unfilled.
     ''' </summary>
-    Private Sub FillReportFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillReportFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooterSection.Format
         Dim fDoc As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
         Me.txtTotHT.Text = Format(CDbl(fDoc.txtNetTotal.Text), StringTable2.GetString(9062))
         Me.txtRemise.Text = Format(CDbl(fDoc.txtDiscount.Text), StringTable2.GetString(9062))

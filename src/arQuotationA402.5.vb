@@ -6,7 +6,7 @@ Imports Support
 Partial Public Class arQuotationA402
     Inherits ActiveReport
 
-    Private Sub PopulateQuotationFields(sender As Object, e As EventArgs)
+    Private Sub PopulateQuotationFields(sender As Object, e As EventArgs) Handles PageHeaderSection.Format
         Dim sNotification As String
         Dim sNotification2 As String
 

@@ -12,7 +12,7 @@ Partial Public Class arQuotationA403
     ''' Every amount is parsed with CDbl from the form's text, so an empty or non-numeric field
     ''' throws before anything is shown.
     ''' </summary>
-    Private Sub FillQuotationTotals(sender As Object, e As EventArgs)
+    Private Sub FillQuotationTotals(sender As Object, e As EventArgs) Handles PageFooterSection.Format
         Dim objParent As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
         txtTotalPrice.Text = Format(CDbl(objParent.txtNetTotal.Text), StringTable2.GetString(9062))
         txtDiscountAmount.Text = Format(CDbl(objParent.txtDiscount.Text), StringTable2.GetString(9062))

@@ -10,7 +10,7 @@ Partial Public Class arQuotationA403
     ''' its own controls, but the client address is built in three steps that must stay in order:
     ''' postal code and city, then the address lines, then the region and country.
     ''' </summary>
-    Private Sub PopulateReportSections(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PopulateReportSections(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeaderSection.Format
         Dim addressText, locationText As String
         Dim parts As String()
         Dim quotationForm As frmQuotationDetail

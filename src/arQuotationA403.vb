@@ -57,7 +57,7 @@ Partial Public Class arQuotationA403
     ''' Runs once per detail row. It sets EOF once the counter passes the configured number of rows
     ''' per page, which stops the fill.
     ''' </summary>
-    Private Sub DetailFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub DetailFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
 
         ' The counter is not reset here, so a later fetch starts from the value left by the
         ' previous one.
@@ -80,7 +80,7 @@ Partial Public Class arQuotationA403
     ''' <summary>
     ''' Applies the stored page layout and then empties the text boxes.
     ''' </summary>
-    Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
 
         With Me.PageSettings
