@@ -11,7 +11,7 @@ Partial Public Class arQuotationA401
 #Region "Methods"
     Private Sub FillReportFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageFooterBand.Format
         Dim iTotalisation As Integer
-        With frmQuotationDetail
+        With ReportContext.ActiveDocument.QuotationDetail
             ' CDbl raises an error on empty or non-numeric screen text, so every amount field must
             ' hold a number before the report is filled.
             txtTotalHT.Text = Format(CDbl(.txtNetTotal.Text), StringTable2.GetString(9062))
@@ -88,13 +88,13 @@ Partial Public Class arQuotationA401
             End If
         End With
 
-        iTotalisation = frmQuotationDetail.cboTotalisation.SelectedIndex
+        iTotalisation = ReportContext.ActiveDocument.QuotationDetail.cboTotalisation.SelectedIndex
         ' The closing text depends only on the totalisation selection; the delay from the screen
         ' is inserted in either case.
         If iTotalisation = ResourceReader.ReadInt32(171716) Then
-            lblConditions.Text = StringTable2.GetString(323279) & frmQuotationDetail.txtDeliveryTerms.Text & StringTable2.GetString(10647)
+            lblConditions.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtDeliveryTerms.Text & StringTable2.GetString(10647)
         Else
-            lblConditions.Text = StringTable2.GetString(295544) & frmQuotationDetail.txtDeliveryTerms.Text & StringTable2.GetString(10647)
+            lblConditions.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.QuotationDetail.txtDeliveryTerms.Text & StringTable2.GetString(10647)
         End If
     End Sub
 

@@ -6,7 +6,7 @@ Partial Public Class arQuotationA402
 
     Private Sub PrintDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         txtItem.Text = CStr(_quotationNo) & ""
-        Dim frm As frmQuotationDetail = frmQuotationDetail
+        Dim frm As frmQuotationDetail = Support.ReportContext.ActiveDocument.QuotationDetail
         txtDescription.Text = Trim(CStr(frm.dgvData.Rows(_currentRow).Cells("sDes").Value))
         Dim isChecked As Boolean
         If Trim(CStr(frm.dgvData.Rows(_currentRow).Cells("dWrantyExp").Value)) <> "" Then
@@ -16,7 +16,7 @@ Partial Public Class arQuotationA402
         txtQty.Text = Format(CDbl(frm.dgvData.Rows(_currentRow).Cells("iQty").Value), "#,##0.00")
         txtUnit.Text = Trim(CStr(frm.dgvData.Rows(_currentRow).Cells("sUnit").Value))
         txtPrice.Text = Format(CDbl(frm.dgvData.Rows(_currentRow).Cells("curPrice").Value), "#,##0.00")
-        isChecked = frmQuotationDetail.chkShowVat.Checked
+        isChecked = Support.ReportContext.ActiveDocument.QuotationDetail.chkShowVat.Checked
         If isChecked Then
             txtCashPrice.Text = Format(CDbl(frm.dgvData.Rows(_currentRow).Cells("curCashPrice").Value), "#,##0.00")
         Else

@@ -271,4 +271,14 @@ Partial Public Class frmQuotationDetail
 
 #End Region
 
+    ''' <summary>
+    ''' What the A402 quotation layout prints about the quotation besides its boxes: whether it goes
+    ''' to a family rather than a client, its language (0 the local one, 1 English), the kind of form
+    ''' it prints as (arQuotationA402's document kinds, 0 for none) and its four note texts.
+    ''' </summary>
+    Friend bFamiliar As Boolean
+    Friend iLanguage As Integer
+    Friend iIDFormDetl As Integer
+    Friend sNote1, sNote2, sNote3, sNote4 As String
+
 End Class

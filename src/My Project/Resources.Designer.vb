@@ -90,5 +90,23 @@ Namespace My.Resources
                 Return ResourceManager.GetString("LoginPasswordNotValid", resourceCulture)
             End Get
         End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to Tax ID:
+        '''</summary>
+        Friend ReadOnly Property Proposal_ENFISCID() As String
+            Get
+                Return ResourceManager.GetString("Proposal_ENFISCID", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string similar to .
+        '''</summary>
+        Friend ReadOnly Property Proposal_prs_41() As String
+            Get
+                Return ResourceManager.GetString("Proposal_prs_41", resourceCulture)
+            End Get
+        End Property
     End Module
 End Namespace

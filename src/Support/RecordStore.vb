@@ -77,6 +77,10 @@ Namespace Global.Support
             Public Setting As String
             ''' <summary>Whether the receipts print the customer's previous balance.</summary>
             Public ShowPreviousDue As Boolean
+            ''' <summary>Whether the quotations print the company's notes, its notification lines and the
+            ''' estimate note, and whether they print NotePrintDefault in place of the quotation's note.</summary>
+            Public PrintNotification, PrintAdditionalNotification, PrintEstimationNote, PrintNoteAuto As Boolean
+            Public NotePrintDefault As String
         End Structure
 
         Public Structure ReceiptRecord
@@ -209,6 +213,12 @@ Namespace Global.Support
             Public StampText As String
             Public ShowSlogan As Boolean
             Public ShowValidityDate As Boolean
+            ''' <summary>
+            ''' The company's details that the A402 quotation prints besides those above: the dialling
+            ''' prefix before its phone and fax, the preposition before the city, the English address,
+            ''' phones and country, the certified e-mail, a second note and the two notification lines.
+            ''' </summary>
+            Public PhonePrefix, CityPreposition, PhoneEnglish, FaxEnglish, AddressEnglish, CityEnglish, CityPrepositionEnglish, CountryEnglish, CertifiedEmail, Notes2, NotificationLine1, NotificationLine2 As String
         End Structure
     End Module
 End Namespace
