@@ -67,25 +67,25 @@ Partial Public Class arReceiptA406
                     Me.txtVATInv1.Text = StringTable2.GetString(61924)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 2
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 3
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 4
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 5
                     Me.txtVATInv1.Text = StringTable2.GetString(325741)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 6
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 7
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 8
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail.txtVATNote.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
             End Select
         End If
@@ -224,7 +224,7 @@ Partial Public Class arReceiptA406
             Me.txtCustomerAddress.Text = frm._addressTextBox.Text
         End If
         Me.txtBuyerTaxCode.Text = "" & frm._customerTaxIdTextBox.Text
-        Me.txtBuyerAccount.Text = "" & frm.txtAccountNo.Text
+        Me.txtBuyerAccount.Text = "" & frm.txtBankAccountNo.Text
         ' The due date goes through several conversions before it is formatted. The delivery
         ' date is formatted directly. Each uses a date format read from resources.
         Me.txtDueDate.Text = "" & InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm._dateDuePicker)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
