@@ -49,13 +49,13 @@ Partial Public Class arQuotationA4
     ''' ActiveReports raises this before each record, and the EOF value set here decides whether
     ''' another record is fetched. This handler therefore caps how many detail rows print.
     ''' </summary>
-    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The step added is read from resources rather than fixed here. Integer addition throws
         ' OverflowException under VB's default checked arithmetic.
         _pageNumber = _pageNumber + CInt(Support.ResourceReader.ReadInt32(168352))
         ' The test is strictly greater, so this branch is taken only once the count passes the
-        ' configured row count, not when it equals it.
-        If _pageNumber > CInt(Globals.clsProduct.intCompanyDetailRowCount) Then
+        ' quotation grid's row count, not when it equals it.
+        If _pageNumber > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData) Then
             eArgs.EOF = CBool(Support.ResourceReader.ReadInt32(168356))
             Exit Sub
         Else

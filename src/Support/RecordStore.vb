@@ -152,6 +152,10 @@ Namespace Global.Support
                     Return RecordStore.Product.Email
                 End Get
             End Property
+            ''' <summary>Whether the quotations print the company's notes, its notification lines and the
+            ''' estimate note, and whether they print NotePrintDefault in place of the quotation's note.</summary>
+            Public PrintNotification, PrintAdditionalNotification, PrintEstimationNote, PrintNoteAuto As Boolean
+            Public NotePrintDefault As String
         End Structure
 
         Public Structure ReceiptRecord
@@ -305,6 +309,11 @@ Namespace Global.Support
                     Return RecordStore.Defaults.MasterCompanyId
                 End Get
             End Property
+            ''' The company's details that the A402 quotation prints besides those above: the dialling
+            ''' prefix before its phone and fax, the preposition before the city, the English address,
+            ''' phones and country, the certified e-mail, a second note and the two notification lines.
+            ''' </summary>
+            Public PhonePrefix, CityPreposition, PhoneEnglish, FaxEnglish, AddressEnglish, CityEnglish, CityPrepositionEnglish, CountryEnglish, CertifiedEmail, Notes2, NotificationLine1, NotificationLine2 As String
         End Structure
     End Module
 End Namespace
