@@ -17,7 +17,7 @@ Partial Public Class arReceiptTaxA401
             .Orientation = CType(ResourceReader.ReadInt32(244604), PageOrientation)
             ' Only selections 0 to 2 set the paper; any other index keeps the report's own paper.
             ' Selection 2 also sets an explicit width and height.
-            Select Case frmInvoiceDetail._paperSizeComboBox.SelectedIndex
+            Select Case frmInvoiceDetail.cbStampPosition.SelectedIndex
                 Case 0
                     .PaperKind = CType(ResourceReader.ReadInt32(244608), PaperKind)
                 Case 1
@@ -59,7 +59,7 @@ Partial Public Class arReceiptTaxA401
         TextBox22.Text = ""
         txtUnit.Text = ""
         TextBox23.Text = StringTable2.GetString(232)
-        lblCustomerName.Text = frmInvoiceDetail.CustomerComboBox.Text.Trim()
+        lblCustomerName.Text = frmInvoiceDetail.cmbClients.Text.Trim()
     End Sub
 
     ''' <summary>
@@ -69,31 +69,31 @@ Partial Public Class arReceiptTaxA401
     Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         txtRowNumber.Text = CStr(_lastRowIndex) & StringTable2.GetString(3425)
         With frmInvoiceDetail
-            If ._showIdCheckBox.Checked Then
-                txtItemName.Text = Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244628)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244632)).Value))
+            If .chkShowCode.Checked Then
+                txtItemName.Text = Trim(CStr(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244628)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244632)).Value))
             Else
-                txtItemName.Text = Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244636)).Value))
+                txtItemName.Text = Trim(CStr(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244636)).Value))
             End If
-            If Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244640)).Value)) <> "" Then
-                If ._chkPrintDescription.Checked Then
-                    txtItemName.Text = txtItemName.Text & StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244656)).Value))
+            If Trim(CStr(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244640)).Value)) <> "" Then
+                If .chkShowNotes.Checked Then
+                    txtItemName.Text = txtItemName.Text & StringTable2.GetString(130359) & Trim(CStr(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244656)).Value))
                 End If
             End If
-            txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244660)).Value), StringTable2.GetString(9062))
-            txtUnit.Text = Trim(CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244664)).Value))
+            txtQuantity.Text = Format(CDbl(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244660)).Value), StringTable2.GetString(9062))
+            txtUnit.Text = Trim(CStr(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244664)).Value))
         End With
         ' With prices hidden, price, tax and total show the form's empty-value text and nothing is
         ' added to _pageScale.
-        If frmInvoiceDetail._chkPrintMoney.Checked Then
+        If frmInvoiceDetail.chkShowPrices.Checked Then
             With frmInvoiceDetail
-                txtPrice.Text = Format(CDbl(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244668)).Value), StringTable2.GetString(9062))
-                If frmInvoiceDetail.AmountRadioButton.Checked Then
-                    txtTax.Text = Format(CDbl(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244672)).Value), StringTable2.GetString(9062))
+                txtPrice.Text = Format(CDbl(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244668)).Value), StringTable2.GetString(9062))
+                If frmInvoiceDetail.rbTaxValue.Checked Then
+                    txtTax.Text = Format(CDbl(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244672)).Value), StringTable2.GetString(9062))
                 Else
                     ' The raw cell value is joined to a suffix here, not number-formatted.
-                    txtTax.Text = CStr(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244676)).Value & StringTable2.GetString(10647))
+                    txtTax.Text = CStr(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244676)).Value & StringTable2.GetString(10647))
                 End If
-                txtTotal.Text = Format(CDbl(._dataGridView.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244680)).Value), StringTable2.GetString(9062))
+                txtTotal.Text = Format(CDbl(.dgvDetails.Rows(_recordCount).Cells(ResourceReader.ReadInt32(244680)).Value), StringTable2.GetString(9062))
             End With
             ' Adds the formatted total text, not the raw cell, so the sum uses the rounded display
             ' value. That text must parse back with CDbl under the current culture.

@@ -26,40 +26,40 @@ Partial Public Class arReceiptTaxA401
             frm = Nothing
         Else
             frm = frmInvoiceDetail
-            If frm._chkPrintMoney.Checked Then
+            If frm.chkShowAmounts.Checked Then
                 ' CDbl raises an exception on empty or non-numeric text, so every amount field
                 ' on the form must hold a number when amounts are shown.
-                txtGrossAmount.Text = Format(CDbl(frm._netTotalTextBox.Text), StringTable2.GetString(9062))
-                txtDiscount.Text = Format(CDbl(frm._discountTextBox.Text), StringTable2.GetString(9062))
-                lblTaxRate.Text = StringTable2.GetString(295484) & frm._vatRateTextBox.Text & StringTable2.GetString(10647)
-                txtTax.Text = Format(CDbl(frm._vatTextBox.Text), StringTable2.GetString(9062))
+                txtGrossAmount.Text = Format(CDbl(frm.txtGrossAmount.Text), StringTable2.GetString(9062))
+                txtDiscount.Text = Format(CDbl(frm.txtDiscountAmount.Text), StringTable2.GetString(9062))
+                lblTaxRate.Text = StringTable2.GetString(295484) & frm.txtTaxRate.Text & StringTable2.GetString(10647)
+                txtTax.Text = Format(CDbl(frm.txtTax.Text), StringTable2.GetString(9062))
                 txtOtherTax.Text = Format(CDbl(frm.txtOtherTaxAmount.Text), StringTable2.GetString(9062))
-                If frm._taxTypeComboBox.SelectedIndex = ResourceReader.ReadInt32(244696) Then
-                    txtNetAmount.Text = Format(CDbl(frm._netTotalTextBox.Text) - CDbl(txtDiscount.Text) - CDbl(txtTax.Text) - CDbl(txtOtherTax.Text), StringTable2.GetString(9062))
+                If frm.cboTaxType.SelectedIndex = ResourceReader.ReadInt32(244696) Then
+                    txtNetAmount.Text = Format(CDbl(frm.txtGrossAmount.Text) - CDbl(txtDiscount.Text) - CDbl(txtTax.Text) - CDbl(txtOtherTax.Text), StringTable2.GetString(9062))
                 Else
                     ' Other tax is not subtracted here, so the same figures give 750.
-                    txtNetAmount.Text = Format(CDbl(frm._netTotalTextBox.Text) - CDbl(txtDiscount.Text) - CDbl(txtTax.Text), StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(frm.txtGrossAmount.Text) - CDbl(txtDiscount.Text) - CDbl(txtTax.Text), StringTable2.GetString(9062))
                 End If
-                txtTotal.Text = Format(CDbl(frm._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                txtTotal.Text = Format(CDbl(frm.txtTotal.Text), StringTable2.GetString(9062))
                 ' Reads back the formatted total with CDbl and CStr, so the words come from
                 ' the bare number, not the display format.
                 txtTotalInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtTotal.Text)))
             Else
                 ' Hidden amounts copy the form's blank placeholder text, but the total in
                 ' words is set to empty.
-                txtGrossAmount.Text = frm.txtEmptyValue.Text
-                txtDiscount.Text = frm.txtEmptyValue.Text
-                lblTaxRate.Text = StringTable2.GetString(295484) & frm._vatRateTextBox.Text & StringTable2.GetString(10647)
-                txtTax.Text = frm.txtEmptyValue.Text
-                txtOtherTax.Text = frm.txtEmptyValue.Text
-                txtNetAmount.Text = frm.txtEmptyValue.Text
-                txtTotal.Text = frm.txtEmptyValue.Text
+                txtGrossAmount.Text = frm.txtBlank.Text
+                txtDiscount.Text = frm.txtBlank.Text
+                lblTaxRate.Text = StringTable2.GetString(295484) & frm.txtTaxRate.Text & StringTable2.GetString(10647)
+                txtTax.Text = frm.txtBlank.Text
+                txtOtherTax.Text = frm.txtBlank.Text
+                txtNetAmount.Text = frm.txtBlank.Text
+                txtTotal.Text = frm.txtBlank.Text
                 txtTotalInWords.Text = ""
             End If
 
             If frm.chkShowTaxId.Checked Then
                 ' Removes every occurrence of the StringTable2 entry from the trimmed tax id.
-                txtTaxId.Text = "" & Replace(Trim(frm._customerTaxIdTextBox.Text), StringTable2.GetString(232), "")
+                txtTaxId.Text = "" & Replace(Trim(frm.txtTaxId.Text), StringTable2.GetString(232), "")
             Else
                 txtTaxId.Text = ""
             End If
@@ -103,8 +103,8 @@ Partial Public Class arReceiptTaxA401
 
             If RecordStore.Product.ShowDate Then
                 ' The date needs both the product setting and the form checkbox.
-                If frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
-                    lblDate.Text = Format(frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                If frmInvoiceDetail.chkShowDate.Checked Then
+                    lblDate.Text = Format(frmInvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
                     lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(244744))
                 End If
             End If
@@ -113,16 +113,16 @@ Partial Public Class arReceiptTaxA401
 
         ' This block runs for empty receipts too, so they still get the document label, footer
         ' note and box visibility.
-        intTaxType = frmInvoiceDetail._taxTypeComboBox.SelectedIndex
+        intTaxType = frmInvoiceDetail.cboTaxType.SelectedIndex
         If intTaxType = ResourceReader.ReadInt32(244748) Then
-            lblDocumentType.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            lblDocumentType.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
         Else
-            lblDocumentType.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            lblDocumentType.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
         End If
 
         txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)
 
-        cboMode = frmInvoiceDetail._printFormatComboBox
+        cboMode = frmInvoiceDetail.cboPrintMode
         ' The index is shifted by a resource offset. Only results 0 to 2 use the first set of
         ' visibilities; any other result takes Case Else.
         Select Case cboMode.SelectedIndex - ResourceReader.ReadInt32(244752)

@@ -17,11 +17,11 @@ Partial Public Class arReceiptTaxA401
         ' The tax check box picks between two title tables. Each table subtracts its own offset
         ' from the receipt type, so the Case numbers count from that offset and not from the raw
         ' combo value.
-        If If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.TaxableCheckBox), 1, 0) = ResourceReader.ReadInt32(244804) Then
+        If If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkVat), 1, 0) = ResourceReader.ReadInt32(244804) Then
             ' Visual Basic Select has no fall-through. A receipt type missing from this list, such
             ' as 2 here, leaves both title labels as designed. Case 3 sets only the subtitle and
             ' Case 4 sets only the title.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(244808)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(244808)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
@@ -51,7 +51,7 @@ Partial Public Class arReceiptTaxA401
         Else
             ' In this table most receipt types take the title typed on the invoice screen rather
             ' than a fixed string. Only cases 0, 1 and 6 use fixed titles.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(244812)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(244812)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
@@ -62,40 +62,40 @@ Partial Public Class arReceiptTaxA401
                 ' not share the Case 3 branch.
                 Case 2
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(303761))
                 Case 5
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
                 Case 6
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(295313))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(303761))
                 Case 9
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReceiptTitle)))
                     TextSetter.Invoke(lblTitleSub, StringTable2.GetString(303761))
             End Select
         End If
 
         ' The visibility of the customer code label changes only when this test passes. Otherwise
         ' it keeps its designed state.
-        If SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerIdTextBox), "", ResourceReader.ReadInt32(244816) <> 0) = ResourceReader.ReadInt32(244820) Then
+        If SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCustomerCode), "", ResourceReader.ReadInt32(244816) <> 0) = ResourceReader.ReadInt32(244820) Then
             Holder009.Invoke(lblCustomerCode, ResourceReader.ReadInt32(244824) <> 0)
         End If
 
         ' The page index picks the remark: remark 1 on one page and remark 2 on the other. Visual
         ' Basic And evaluates both sides, so both remark boxes are read whatever the page index
         ' is.
-        If _pageIndex = ResourceReader.ReadInt32(244828) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox)), "", ResourceReader.ReadInt32(244832) <> 0) = ResourceReader.ReadInt32(244836), 1, 0) = ResourceReader.ReadInt32(244840) Then
-            TextSetter.Invoke(txtRemark, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox))
+        If _pageIndex = ResourceReader.ReadInt32(244828) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark1)), "", ResourceReader.ReadInt32(244832) <> 0) = ResourceReader.ReadInt32(244836), 1, 0) = ResourceReader.ReadInt32(244840) Then
+            TextSetter.Invoke(txtRemark, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark1))
         ElseIf If(_pageIndex = ResourceReader.ReadInt32(244844), 1, 0) = ResourceReader.ReadInt32(244848) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark2)), "", ResourceReader.ReadInt32(244852) <> 0) = ResourceReader.ReadInt32(244856), 1, 0) = ResourceReader.ReadInt32(244860) Then
             TextSetter.Invoke(txtRemark, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark2))
         End If
@@ -105,7 +105,7 @@ Partial Public Class arReceiptTaxA401
         If SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)) Then
             ' When the first check passes and the logo box is ticked, only the picture is set. The
             ' four company fields below keep their designed settings in that case.
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(244864) <> 0)
                 AssetHolder2.Invoke(picLogo)
@@ -143,12 +143,12 @@ Partial Public Class arReceiptTaxA401
 
         ' The company name gets the branch name added only when the branch test passes. Otherwise
         ' it is the company name alone.
-        If If(SlotHolder106.Call(RecordStore.Product.Branch, "", ResourceReader.ReadInt32(244916) <> 0) = ResourceReader.ReadInt32(244920), 1, 0) = ResourceReader.ReadInt32(244924) Then
+        If If(SlotHolder106.Call(RecordStore.Product.BranchName, "", ResourceReader.ReadInt32(244916) <> 0) = ResourceReader.ReadInt32(244920), 1, 0) = ResourceReader.ReadInt32(244924) Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(244928))
             parts(ResourceReader.ReadInt32(244932)) = ""
             parts(ResourceReader.ReadInt32(244936)) = SelfHolder042.Call(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(244940)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(244944)) = RecordStore.Product.Branch
+            parts(ResourceReader.ReadInt32(244944)) = RecordStore.Product.BranchName
             parts(ResourceReader.ReadInt32(244948)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Call(parts))
         Else
@@ -197,16 +197,16 @@ Partial Public Class arReceiptTaxA401
         If If(RecordStore.Product.IsHeadOffice, 1, 0) = ResourceReader.ReadInt32(245148) Then
             ' District is compared with a fixed string from the string table. That comparison
             ' picks which separators go around road and district.
-            If SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.Area), StringTable2.GetString(109006), ResourceReader.ReadInt32(245152) <> 0) = ResourceReader.ReadInt32(245156) Then
+            If SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.District), StringTable2.GetString(109006), ResourceReader.ReadInt32(245152) <> 0) = ResourceReader.ReadInt32(245156) Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(245160))
                 parts(ResourceReader.ReadInt32(245164)) = ""
                 parts(ResourceReader.ReadInt32(245168)) = RecordStore.Product.HouseNo
                 parts(ResourceReader.ReadInt32(245172)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(245176)) = SelfHolder042.Call(RecordStore.Product.Street)
+                parts(ResourceReader.ReadInt32(245176)) = SelfHolder042.Call(RecordStore.Product.Road)
                 parts(ResourceReader.ReadInt32(245180)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(245184)) = SelfHolder042.Call(RecordStore.Product.Area)
+                parts(ResourceReader.ReadInt32(245184)) = SelfHolder042.Call(RecordStore.Product.District)
                 parts(ResourceReader.ReadInt32(245188)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(245192)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+                parts(ResourceReader.ReadInt32(245192)) = SelfHolder042.Call(RecordStore.Product.Province)
                 parts(ResourceReader.ReadInt32(245196)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(245200)) = contactText
                 ProtectedSelfHolder040.Invoke(txtAddress, SharedHolder031.Call(parts))
@@ -215,11 +215,11 @@ Partial Public Class arReceiptTaxA401
                 parts(ResourceReader.ReadInt32(245208)) = ""
                 parts(ResourceReader.ReadInt32(245212)) = SelfHolder042.Call(RecordStore.Product.HouseNo)
                 parts(ResourceReader.ReadInt32(245216)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(245220)) = SelfHolder042.Call(RecordStore.Product.Street)
+                parts(ResourceReader.ReadInt32(245220)) = SelfHolder042.Call(RecordStore.Product.Road)
                 parts(ResourceReader.ReadInt32(245224)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(245228)) = SelfHolder042.Call(RecordStore.Product.Area)
+                parts(ResourceReader.ReadInt32(245228)) = SelfHolder042.Call(RecordStore.Product.District)
                 parts(ResourceReader.ReadInt32(245232)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(245236)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+                parts(ResourceReader.ReadInt32(245236)) = SelfHolder042.Call(RecordStore.Product.Province)
                 parts(ResourceReader.ReadInt32(245240)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(245244)) = contactText
                 ProtectedSelfHolder040.Invoke(txtAddress, SharedHolder031.Call(parts))
@@ -229,11 +229,11 @@ Partial Public Class arReceiptTaxA401
             parts(ResourceReader.ReadInt32(245252)) = ""
             parts(ResourceReader.ReadInt32(245256)) = RecordStore.Product.HouseNo
             parts(ResourceReader.ReadInt32(245260)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(245264)) = SelfHolder042.Call(RecordStore.Product.Street)
+            parts(ResourceReader.ReadInt32(245264)) = SelfHolder042.Call(RecordStore.Product.Road)
             parts(ResourceReader.ReadInt32(245268)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(245272)) = SelfHolder042.Call(RecordStore.Product.Area)
+            parts(ResourceReader.ReadInt32(245272)) = SelfHolder042.Call(RecordStore.Product.District)
             parts(ResourceReader.ReadInt32(245276)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(245280)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+            parts(ResourceReader.ReadInt32(245280)) = SelfHolder042.Call(RecordStore.Product.Province)
             parts(ResourceReader.ReadInt32(245284)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(245288)) = contactText
             ProtectedSelfHolder040.Invoke(txtAddress, SharedHolder031.Call(parts))
@@ -244,35 +244,35 @@ Partial Public Class arReceiptTaxA401
         If If(SlotHolder106.Call(RecordStore.Product.Email, "", ResourceReader.ReadInt32(245292) <> 0) = ResourceReader.ReadInt32(245296), 1, 0) = ResourceReader.ReadInt32(245300) Or If(SlotHolder106.Call(RecordStore.Product.Website, "", ResourceReader.ReadInt32(245304) <> 0) = ResourceReader.ReadInt32(245308), 1, 0) = ResourceReader.ReadInt32(245312) Then
             ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Call(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), onlineText))
         End If
-        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Call("", RecordStore.Product.TaxNumber))
+        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Call("", RecordStore.Product.TaxId))
 
         With ReportContext.ActiveDocument.InvoiceDetail
-            ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(._customerNameTextBox)))
+            ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(.txtCustomerName)))
             ' The name copy field is filled by a different call from the main name field. Its
             ' visibility is set further down from the name copy check box.
-            ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(._customerNameTextBox)))
-            ProtectedSelfHolder040.Invoke(txtCustomerNo, SelfHolder042.Call(Holder045.Invoke(._customerIdTextBox)))
+            ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(.txtCustomerName)))
+            ProtectedSelfHolder040.Invoke(txtCustomerNo, SelfHolder042.Call(Holder045.Invoke(.txtCustomerCode)))
             ' When the contact test fails, the contact field is set to an empty string rather than
             ' left with its designed text.
-            If SlotHolder078.Call(PloverHolder.Invoke(.txtAttention), ResourceReader.ReadInt32(245316), ResourceReader.ReadInt32(245320) <> 0) Then
-                ProtectedSelfHolder040.Invoke(txtContact, SelfHolder042.Call(Holder045.Invoke(.txtAttention)))
+            If SlotHolder078.Call(PloverHolder.Invoke(.txtContact), ResourceReader.ReadInt32(245316), ResourceReader.ReadInt32(245320) <> 0) Then
+                ProtectedSelfHolder040.Invoke(txtContact, SelfHolder042.Call(Holder045.Invoke(.txtContact)))
             Else
                 ProtectedSelfHolder040.Invoke(txtContact, "")
             End If
-            ProtectedSelfHolder040.Invoke(txtAddress1, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(._addressTextBox))))
-            ProtectedSelfHolder040.Invoke(txtAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(._customerAmphurTextBox))))
-            ProtectedSelfHolder040.Invoke(txtAddress3, DayHolder.Call("", Holder045.Invoke(._customerProvinceTextBox)))
-            If SlotHolder078.Call(PloverHolder.Invoke(._addressTextBox), ResourceReader.ReadInt32(245324), ResourceReader.ReadInt32(245328) <> 0) Then
-                ProtectedSelfHolder040.Invoke(txtCustomerAddress, Holder045.Invoke(._addressTextBox))
+            ProtectedSelfHolder040.Invoke(txtAddress1, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(.txtAddress1))))
+            ProtectedSelfHolder040.Invoke(txtAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(.txtAddress2))))
+            ProtectedSelfHolder040.Invoke(txtAddress3, DayHolder.Call("", Holder045.Invoke(.txtAddress3)))
+            If SlotHolder078.Call(PloverHolder.Invoke(.txtAddress1), ResourceReader.ReadInt32(245324), ResourceReader.ReadInt32(245328) <> 0) Then
+                ProtectedSelfHolder040.Invoke(txtCustomerAddress, Holder045.Invoke(.txtAddress))
             End If
-            ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Call("", Holder045.Invoke(._customerTaxIdTextBox)))
-            ProtectedSelfHolder040.Invoke(txtBranch, DayHolder.Call("", Holder045.Invoke(.txtCustomerBranch)))
+            ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Call("", Holder045.Invoke(.txtTaxId)))
+            ProtectedSelfHolder040.Invoke(txtBranch, DayHolder.Call("", Holder045.Invoke(.txtBranch)))
             ' The document date goes through extra conversions before formatting. The due date
             ' below is formatted straight from its picker. Each takes its DateFormat from a
             ' resource value.
-            ProtectedSelfHolder040.Invoke(txtDocumentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(245332), DateFormat))))
-            ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(._dateDuePicker), CType(ResourceReader.ReadInt32(245336), DateFormat))))
-            ProtectedSelfHolder040.Invoke(txtDocumentNo, DayHolder.Call("", Holder045.Invoke(._invoiceIdTextBox)))
+            ProtectedSelfHolder040.Invoke(txtDocumentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(.dtpDocumentDate)))), CType(ResourceReader.ReadInt32(245332), DateFormat))))
+            ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(.dtpDueDate), CType(ResourceReader.ReadInt32(245336), DateFormat))))
+            ProtectedSelfHolder040.Invoke(txtDocumentNo, DayHolder.Call("", Holder045.Invoke(.txtDocumentNo)))
             ' Each field and its label are switched together so a caption never shows without its
             ' value. Both branches assign a value, so visibility does not depend on the designer
             ' here.
@@ -281,14 +281,14 @@ Partial Public Class arReceiptTaxA401
             Else
                 Holder009.Invoke(txtCustomerNameCopy, ResourceReader.ReadInt32(245344) <> 0)
             End If
-            If BoolConverter.Invoke(._dateInvoiceCheckBox) Then
+            If BoolConverter.Invoke(.chkShowDocumentDate) Then
                 Holder009.Invoke(txtDocumentDate, ResourceReader.ReadInt32(245348) <> 0)
                 Holder009.Invoke(lblDocumentDate, ResourceReader.ReadInt32(245352) <> 0)
             Else
                 Holder009.Invoke(txtDocumentDate, ResourceReader.ReadInt32(245356) <> 0)
                 Holder009.Invoke(lblDocumentDate, ResourceReader.ReadInt32(245360) <> 0)
             End If
-            If BoolConverter.Invoke(._dateDueCheckBox) Then
+            If BoolConverter.Invoke(.chkShowDueDate) Then
                 Holder009.Invoke(txtDueDate, ResourceReader.ReadInt32(245364) <> 0)
                 Holder009.Invoke(lblDueDate, ResourceReader.ReadInt32(245368) <> 0)
             Else
