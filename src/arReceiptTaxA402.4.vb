@@ -14,42 +14,42 @@ Partial Public Class arReceiptTaxA402
 
         With My.Forms.frmInvoiceDetail
 
-            If .chkShowNameCopy.Checked Then
-                depositor_Text.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247940)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247944)).Value))
+            If .chkJoinNames.Checked Then
+                depositor_Text.Text = Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247940)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247944)).Value))
             Else
-                depositor_Text.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247948)).Value))
+                depositor_Text.Text = Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247948)).Value))
             End If
 
-            If Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247952)).Value)) <> "" Then
+            If Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247952)).Value)) <> "" Then
 
-                If ._chkPrintDescription.Checked Then
-                    depositor_Text.Text = depositor_Text.Text & StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247968)).Value))
+                If .chkAppendNotes.Checked Then
+                    depositor_Text.Text = depositor_Text.Text & StringTable2.GetString(130359) & Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247968)).Value))
                 End If
 
             End If
 
-            txtDeductionAmount_Text.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247972)).Value), StringTable2.GetString(9062))
+            txtDeductionAmount_Text.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247972)).Value), StringTable2.GetString(9062))
 
-            txtRelationClaimant_Text.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247976)).Value))
+            txtRelationClaimant_Text.Text = Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247976)).Value))
 
         End With
 
-        If My.Forms.frmInvoiceDetail._chkPrintMoney.Checked Then
+        If My.Forms.frmInvoiceDetail.chkShowAmounts.Checked Then
 
             With My.Forms.frmInvoiceDetail
 
-                txtTaxableAmount_Text.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247980)).Value), StringTable2.GetString(9062))
+                txtTaxableAmount_Text.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247980)).Value), StringTable2.GetString(9062))
 
                 If My.Forms.frmInvoiceDetail.optStoredTax.Checked Then
-                    txtTaxAmount_Text.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247984)).Value), StringTable2.GetString(9062))
+                    txtTaxAmount_Text.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247984)).Value), StringTable2.GetString(9062))
                 Else
                     ' Val gives 0 for non-numeric text, so a bad value there prints a zero tax
                     ' instead of raising an error.
-                    txtTaxAmount_Text.Text = CStr(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247988)).Value) * CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247992)).Value) / ResourceReader.ReadDouble(247996) * Val(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(248004)).Value)))
+                    txtTaxAmount_Text.Text = CStr(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247988)).Value) * CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247992)).Value) / ResourceReader.ReadDouble(247996) * Val(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(248004)).Value)))
                 End If
 
                 ' Reads back the tax text set just above, so it must come after both tax branches.
-                txtTotalAmount_Text.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(248008)).Value) + CDbl(txtTaxAmount_Text.Text), StringTable2.GetString(9062))
+                txtTotalAmount_Text.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(248008)).Value) + CDbl(txtTaxAmount_Text.Text), StringTable2.GetString(9062))
 
             End With
 
@@ -60,9 +60,9 @@ Partial Public Class arReceiptTaxA402
         Else
 
             With My.Forms.frmInvoiceDetail
-                txtTaxableAmount_Text.Text = .txtEmptyValue.Text
-                txtTaxAmount_Text.Text = .txtEmptyValue.Text
-                txtTotalAmount_Text.Text = .txtEmptyValue.Text
+                txtTaxableAmount_Text.Text = .lblBlank.Text
+                txtTaxAmount_Text.Text = .lblBlank.Text
+                txtTotalAmount_Text.Text = .lblBlank.Text
             End With
 
         End If
