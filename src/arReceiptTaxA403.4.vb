@@ -13,7 +13,7 @@ Partial Public Class arReceiptTaxA403
         ' compare flag and the expected result both come from the resource reader.
         blTest = String.Compare(txtReceiptNumber.Text, "", ResourceReader.ReadInt32(252144) <> 0) = ResourceReader.ReadInt32(252148)
         If blTest Then
-            objSalesInv = ReportContext.ActiveDocument.InvoiceDetail
+            objSalesInv = ReportContext.ActiveDocument.InvoiceForm
             txtTotal.Text = ""
             txtWithholding.Text = ""
             txtNetAmount.Text = ""
@@ -28,38 +28,38 @@ Partial Public Class arReceiptTaxA403
             txtObservation.Text = ""
             objSalesInv = InvoiceDetailFormHolder.Form
         Else
-            objInv = ReportContext.ActiveDocument.InvoiceDetail
-            blTest = objInv._chkShowDetail.Checked
+            objInv = ReportContext.ActiveDocument.InvoiceForm
+            blTest = objInv.chkDetailed.Checked
 
             If blTest Then
                 ' CDbl follows the current culture and throws if the form field holds text that is
                 ' not a number, so a detailed receipt needs every amount field filled.
-                txtTotal.Text = Format(CDbl(objInv._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                txtTotal.Text = Format(CDbl(objInv.txtTotal.Text), StringTable2.GetString(9062))
                 txtWithholding.Text = Format(CDbl(objInv.txtWithholdingAmount.Text), StringTable2.GetString(9062))
-                lblCustomer.Text = StringTable2.GetString(295484) & objInv._customerNameTextBox.Text & StringTable2.GetString(10647)
-                txtStamp.Text = Format(CDbl(objInv.txtStampDuty.Text), StringTable2.GetString(9062))
-                txtDiscount.Text = Format(CDbl(objInv._discountTextBox.Text), StringTable2.GetString(9062))
-                blTest = objInv.cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(252152)
+                lblCustomer.Text = StringTable2.GetString(295484) & objInv.txtCustomer.Text & StringTable2.GetString(10647)
+                txtStamp.Text = Format(CDbl(objInv.txtStamp.Text), StringTable2.GetString(9062))
+                txtDiscount.Text = Format(CDbl(objInv.txtDiscountAmount.Text), StringTable2.GetString(9062))
+                blTest = objInv.cboDocumentType.SelectedIndex = ResourceReader.ReadInt32(252152)
                 If blTest Then
                     ' The net amount parses back the texts just formatted above, not the form's
                     ' raw values, so the format must give text that CDbl can read again. For
                     ' example, total 1000, withholding 15, stamp 0.6 and discount 50 give 934.4.
-                    txtNetAmount.Text = Format(CDbl(objInv._grandTotalTextBox.Text) - CDbl(txtWithholding.Text) - CDbl(txtStamp.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(objInv.txtTotal.Text) - CDbl(txtWithholding.Text) - CDbl(txtStamp.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                 Else
                     ' For every other document type the discount is printed but not subtracted
                     ' from the net amount.
-                    txtNetAmount.Text = Format(CDbl(objInv._grandTotalTextBox.Text) - CDbl(txtWithholding.Text) - CDbl(txtStamp.Text), StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(objInv.txtTotal.Text) - CDbl(txtWithholding.Text) - CDbl(txtStamp.Text), StringTable2.GetString(9062))
                 End If
                 txtAmountPaid.Text = Format(CDbl(objInv.txtAmountPaid.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted paid amount, so any rounding done by the
                 ' format is already applied before the conversion.
-                txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(txtAmountPaid.Text)))
+                txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(ConvertAllmontToStr(CDbl(txtAmountPaid.Text)))
             Else
                 ' A receipt that is not detailed shows the form's placeholder text in every amount
                 ' field and leaves the words blank.
                 txtTotal.Text = objInv.txtEmptyValue.Text
                 txtWithholding.Text = objInv.txtEmptyValue.Text
-                lblCustomer.Text = StringTable2.GetString(295484) & objInv._customerNameTextBox.Text & StringTable2.GetString(10647)
+                lblCustomer.Text = StringTable2.GetString(295484) & objInv.txtCustomer.Text & StringTable2.GetString(10647)
                 txtStamp.Text = objInv.txtEmptyValue.Text
                 txtDiscount.Text = objInv.txtEmptyValue.Text
                 txtNetAmount.Text = objInv.txtEmptyValue.Text
@@ -67,18 +67,18 @@ Partial Public Class arReceiptTaxA403
                 txtAmountInWords.Text = ""
             End If
 
-            blTest = objInv._printRemarkCheckBox.Checked
+            blTest = objInv.chkObservation.Checked
             If blTest Then
                 ' Leading and trailing spaces are trimmed first, then every occurrence of the
                 ' table string is removed.
-                txtObservation.Text = "" & Trim(objInv._remarkTextBox.Text).Replace(StringTable2.GetString(232), "")
+                txtObservation.Text = "" & Trim(objInv.txtObservation.Text).Replace(StringTable2.GetString(232), "")
             Else
                 txtObservation.Text = ""
             End If
 
             ' An index outside 0 to 4 leaves the four payment checkboxes and the cheque fields as
             ' the designer set them. Only cases 2 to 4 copy the cheque date and number.
-            Select Case objInv._payMethodComboBox.SelectedIndex
+            Select Case objInv.cboPaymentMode.SelectedIndex
                 Case 0
                     chkEspece.Checked = ResourceReader.ReadInt32(252156) <> 0
                     chkCBancaire.Checked = ResourceReader.ReadInt32(252160) <> 0
@@ -94,8 +94,8 @@ Partial Public Class arReceiptTaxA403
                     chkCBancaire.Checked = ResourceReader.ReadInt32(252192) <> 0
                     chkCheck.Checked = ResourceReader.ReadInt32(252196) <> 0
                     chkTraite.Checked = ResourceReader.ReadInt32(252200) <> 0
-                    txtChequeDate.Text = objInv._datePaidPicker.Text
-                    txtChequeNumber.Text = objInv._bankRefTextBox.Text
+                    txtChequeDate.Text = objInv.dtpChequeDate.Text
+                    txtChequeNumber.Text = objInv.txtChequeNumber.Text
                     lblChequeDate.Visible = ResourceReader.ReadInt32(252204) <> 0
                     lblChequeNumber.Visible = ResourceReader.ReadInt32(252208) <> 0
                 Case 3
@@ -103,8 +103,8 @@ Partial Public Class arReceiptTaxA403
                     chkCBancaire.Checked = ResourceReader.ReadInt32(252216) <> 0
                     chkCheck.Checked = ResourceReader.ReadInt32(252220) <> 0
                     chkTraite.Checked = ResourceReader.ReadInt32(252224) <> 0
-                    txtChequeDate.Text = objInv._datePaidPicker.Text
-                    txtChequeNumber.Text = objInv._bankRefTextBox.Text
+                    txtChequeDate.Text = objInv.dtpChequeDate.Text
+                    txtChequeNumber.Text = objInv.txtChequeNumber.Text
                     lblChequeDate.Visible = ResourceReader.ReadInt32(252228) <> 0
                     lblChequeNumber.Visible = ResourceReader.ReadInt32(252232) <> 0
                 Case 4
@@ -112,12 +112,12 @@ Partial Public Class arReceiptTaxA403
                     chkCBancaire.Checked = ResourceReader.ReadInt32(252240) <> 0
                     chkCheck.Checked = ResourceReader.ReadInt32(252244) <> 0
                     chkTraite.Checked = ResourceReader.ReadInt32(252248) <> 0
-                    txtChequeDate.Text = objInv._datePaidPicker.Text
-                    txtChequeNumber.Text = objInv._bankRefTextBox.Text
+                    txtChequeDate.Text = objInv.dtpChequeDate.Text
+                    txtChequeNumber.Text = objInv.txtChequeNumber.Text
                     lblChequeDate.Visible = ResourceReader.ReadInt32(252252) <> 0
                     lblChequeNumber.Visible = ResourceReader.ReadInt32(252256) <> 0
             End Select
-            txtBank.Text = objInv._bankComboBox.Text
+            txtBank.Text = objInv.txtBank.Text
 
             blTest = RecordStore.Product.ShowLogo
             If blTest Then
@@ -159,52 +159,52 @@ Partial Public Class arReceiptTaxA403
                 End If
             End If
 
-            blShow = RecordStore.Product.ShowTaxId
+            blShow = RecordStore.Product.ShowTaxNumber
             If blShow Then
                 lblTaxNumber.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
                 lblTaxNumber.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252300))
             End If
 
-            blShow = RecordStore.Product.ShowDate
+            blShow = RecordStore.Product.ShowReceiptDate
             If blShow Then
                 ' The printed date needs both the product setting and the form checkbox.
-                blTest = ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked
+                blTest = ReportContext.ActiveDocument.InvoiceForm.chkPrintDate.Checked
                 If blTest Then
-                    lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                    lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceForm.dtpReceiptDate.Value, StringTable2.GetString(22572))
                     lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252304))
                 End If
             End If
 
             ' The copy's date depends only on the form checkbox, not on the product setting.
-            blShow = ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked
+            blShow = ReportContext.ActiveDocument.InvoiceForm.chkPrintDate.Checked
             If blShow Then
-                lblDateCopy.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                lblDateCopy.Text = Format(ReportContext.ActiveDocument.InvoiceForm.dtpReceiptDate.Value, StringTable2.GetString(22572))
                 lblDateCopy.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252308))
             End If
             objInv = InvoiceDetailFormHolder.Form
         End If
 
         ' The header, title, company and number fields below are filled in both branches.
-        lblHeader.Text = "" & RecordStore.Product.HeaderText1
-        intDocumentType = ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
+        lblHeader.Text = "" & RecordStore.Product.HeaderText
+        intDocumentType = ReportContext.ActiveDocument.InvoiceForm.cboDocumentType.SelectedIndex
         blShow = intDocumentType = ResourceReader.ReadInt32(252312)
         If blShow Then
             ' The title prefix depends on the document type chosen on the invoice form.
-            lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceForm.txtNumber.Text & StringTable2.GetString(10647)
         Else
-            lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceForm.txtNumber.Text & StringTable2.GetString(10647)
         End If
 
         txtCompanyName.Text = "" & Trim(RecordStore.Product.CompanyName)
         ' A receipt company name, when the comparison selects it, replaces the company name as
         ' issuer.
-        blShow = If(String.Compare(RecordStore.Product.CompanyName, "", ResourceReader.ReadInt32(252316) <> 0) = ResourceReader.ReadInt32(252320), 1, 0) = ResourceReader.ReadInt32(252324)
+        blShow = If(String.Compare(RecordStore.Product.ReceiptCompanyName, "", ResourceReader.ReadInt32(252316) <> 0) = ResourceReader.ReadInt32(252320), 1, 0) = ResourceReader.ReadInt32(252324)
         If blShow Then
-            txtIssuer.Text = "" & Trim(RecordStore.Product.CompanyName)
+            txtIssuer.Text = "" & Trim(RecordStore.Product.ReceiptCompanyName)
         Else
             txtIssuer.Text = "" & Trim(RecordStore.Product.CompanyName)
         End If
 
-        lblNumber.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+        lblNumber.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceForm.txtNumber.Text & StringTable2.GetString(10647)
     End Sub
 End Class
