@@ -35,48 +35,48 @@ Partial Public Class arReceiptTaxA404
             frmDetails = Support.ReportContext.ActiveDocument.InvoiceDetail
             ' When the form's print-amounts box is ticked, the figures are formatted. When it
             ' is not, the form's placeholder text is shown instead.
-            bTest = Support.BoolConverter.Invoke(frmDetails._chkPrintMoney)
+            bTest = Support.BoolConverter.Invoke(frmDetails.chkPrintAmounts)
             If bTest Then
                 ' CDbl throws if the form field is empty or not numeric, so every amount field
                 ' must hold a number whenever amounts are printed.
-                txtGrossAmount.Text = Format(CDbl(frmDetails._netTotalTextBox.Text), Support.StringTable2.GetString(9062))
-                txtVatAmount.Text = Format(CDbl(frmDetails._vatTextBox.Text), Support.StringTable2.GetString(9062))
-                lblVatRate.Text = Support.StringTable2.GetString(295484) & frmDetails._vatRateTextBox.Text & Support.StringTable2.GetString(10647)
+                txtGrossAmount.Text = Format(CDbl(frmDetails.txtGrossAmount.Text), Support.StringTable2.GetString(9062))
+                txtVatAmount.Text = Format(CDbl(frmDetails.txtVatAmount.Text), Support.StringTable2.GetString(9062))
+                lblVatRate.Text = Support.StringTable2.GetString(295484) & frmDetails.txtVatRate.Text & Support.StringTable2.GetString(10647)
                 txtWithholdingAmount.Text = Format(CDbl(frmDetails.txtWithholdingAmount.Text), Support.StringTable2.GetString(9062))
                 txtStampDutyAmount.Text = Format(CDbl(frmDetails.txtStampDuty.Text), Support.StringTable2.GetString(9062))
                 ' This receipt-type comparison decides only whether stamp duty is subtracted
                 ' from the net amount.
-                bTest = Support.ReceiptHolder.Invoke(frmDetails.cmbInvoiceType) = Support.ResourceReader.ReadInt32(256568)
+                bTest = Support.ReceiptHolder.Invoke(frmDetails.cboReceiptType) = Support.ResourceReader.ReadInt32(256568)
                 If bTest Then
                     ' Net is worked out from the report boxes that were just formatted, so it
                     ' uses the rounding the format produced, not the form's raw values. With
                     ' gross 1000, VAT 160, withholding 30 and stamp 5, net is 805 here and 810
                     ' in the other branch.
-                    txtNetAmount.Text = Format(CDbl(frmDetails._netTotalTextBox.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text) - CDbl(txtStampDutyAmount.Text), Support.StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(frmDetails.txtGrossAmount.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text) - CDbl(txtStampDutyAmount.Text), Support.StringTable2.GetString(9062))
                 Else
-                    txtNetAmount.Text = Format(CDbl(frmDetails._netTotalTextBox.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text), Support.StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(frmDetails.txtGrossAmount.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text), Support.StringTable2.GetString(9062))
                 End If
                 ' Payable is copied from the form, not derived from net, so the two can differ
                 ' on the printed receipt.
-                txtPayableAmount.Text = Format(CDbl(frmDetails._grandTotalTextBox.Text), Support.StringTable2.GetString(9062))
+                txtPayableAmount.Text = Format(CDbl(frmDetails.txtPayableAmount.Text), Support.StringTable2.GetString(9062))
                 ' The amount in words is built from the formatted payable text, so it matches
                 ' the printed figure.
                 txtAmountInWords.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Invoke(CDbl(txtPayableAmount.Text)))
             Else
                 ' Every amount box shows the same placeholder. The VAT rate label is still
                 ' filled, and only the amount in words is emptied.
-                txtGrossAmount.Text = frmDetails.txtEmptyValue.Text
-                txtVatAmount.Text = frmDetails.txtEmptyValue.Text
-                lblVatRate.Text = Support.StringTable2.GetString(295484) & frmDetails._vatRateTextBox.Text & Support.StringTable2.GetString(10647)
-                txtWithholdingAmount.Text = frmDetails.txtEmptyValue.Text
-                txtStampDutyAmount.Text = frmDetails.txtEmptyValue.Text
-                txtNetAmount.Text = frmDetails.txtEmptyValue.Text
-                txtPayableAmount.Text = frmDetails.txtEmptyValue.Text
+                txtGrossAmount.Text = frmDetails.txtEmptyAmount.Text
+                txtVatAmount.Text = frmDetails.txtEmptyAmount.Text
+                lblVatRate.Text = Support.StringTable2.GetString(295484) & frmDetails.txtVatRate.Text & Support.StringTable2.GetString(10647)
+                txtWithholdingAmount.Text = frmDetails.txtEmptyAmount.Text
+                txtStampDutyAmount.Text = frmDetails.txtEmptyAmount.Text
+                txtNetAmount.Text = frmDetails.txtEmptyAmount.Text
+                txtPayableAmount.Text = frmDetails.txtEmptyAmount.Text
                 txtAmountInWords.Text = ""
             End If
 
             'Comments
-            bTest = Support.BoolConverter.Invoke(frmDetails._printRemarkCheckBox)
+            bTest = Support.BoolConverter.Invoke(frmDetails.chkPrintComments)
             If bTest Then
                 ' Concatenating with "" gives an empty string when the call returns Nothing.
                 txtComments.Text = "" & Support.PolicyHolder.Invoke(Support.SelfHolder042.Invoke(frmDetails._remarkTextBox.Text), Support.StringTable2.GetString(232), "")
@@ -85,7 +85,7 @@ Partial Public Class arReceiptTaxA404
             End If
 
             'Payment method
-            Select Case Support.ReceiptHolder.Invoke(frmDetails._payMethodComboBox)
+            Select Case Support.ReceiptHolder.Invoke(frmDetails.cboPaymentMethod)
                 ' Only methods 2 to 4 copy the bank name and cheque number and set their
                 ' captions. Methods 0 and 1 leave those fields as designed. A value outside 0
                 ' to 4 changes no payment label.
@@ -104,8 +104,8 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256608) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256612) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256616) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails._bankComboBox)
-                    txtChequeNumber.Text = frmDetails._bankRefTextBox.Text
+                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
+                    txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256620) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256624) <> 0
                 Case 3
@@ -113,8 +113,8 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256632) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256636) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256640) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails._bankComboBox)
-                    txtChequeNumber.Text = frmDetails._bankRefTextBox.Text
+                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
+                    txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256644) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256648) <> 0
                 Case 4
@@ -122,16 +122,16 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256656) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256660) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256664) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails._bankComboBox)
-                    txtChequeNumber.Text = frmDetails._bankRefTextBox.Text
+                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
+                    txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256668) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256672) <> 0
             End Select
             ' The payment description is copied whatever the payment method is.
-            txtPaymentDescription.Text = frmDetails.txtPaymentDetails.Text
+            txtPaymentDescription.Text = frmDetails.txtPaymentDescription.Text
 
             'Logo
-            bTest = Support.RecordStore.Product.ShowLogo
+            bTest = Support.RecordStore.Product.PrintLogo
             If bTest Then
                 ' The folder and file name are joined with no separator, so the stored values
                 ' must supply it. The existence check hides the picture instead of letting
@@ -149,7 +149,7 @@ Partial Public Class arReceiptTaxA404
             End If
 
             'Stamp
-            bShow = Support.RecordStore.Product.ShowStamp
+            bShow = Support.RecordStore.Product.PrintStamp
             If bShow Then
                 bTest = File.Exists(Support.DatabaseModule.MessageText & Support.RecordStore.Product.StampFile)
                 If bTest Then
@@ -167,9 +167,9 @@ Partial Public Class arReceiptTaxA404
             If bShow Then
                 ' If printing is off or this check fails, the header label keeps its
                 ' design-time text and font.
-                bTest = If(Support.SlotHolder106.Invoke(Support.SelfHolder042.Invoke(Support.RecordStore.Product.HeaderText1), "", Support.ResourceReader.ReadInt32(256700) <> 0) = Support.ResourceReader.ReadInt32(256704), 1, 0) = Support.ResourceReader.ReadInt32(256708)
+                bTest = If(Support.SlotHolder106.Invoke(Support.SelfHolder042.Invoke(Support.RecordStore.Product.HeaderText), "", Support.ResourceReader.ReadInt32(256700) <> 0) = Support.ResourceReader.ReadInt32(256704), 1, 0) = Support.ResourceReader.ReadInt32(256708)
                 If bTest Then
-                    lblHeaderText.Text = Support.StringTable2.GetString(303845) & Support.RecordStore.Product.HeaderText1 & Support.StringTable2.GetString(24774)
+                    lblHeaderText.Text = Support.StringTable2.GetString(303845) & Support.RecordStore.Product.HeaderText & Support.StringTable2.GetString(24774)
                     lblHeaderText.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256712))
                 End If
             End If
@@ -184,19 +184,19 @@ Partial Public Class arReceiptTaxA404
             End If
 
             'Dates
-            bShow = Support.RecordStore.Product.ShowDate
+            bShow = Support.RecordStore.Product.PrintTopDate
             If bShow Then
                 ' The top date needs both the product setting and the form's print-date box.
                 ' The bottom date below needs only the box.
-                bTest = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox)
+                bTest = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate)
                 If bTest Then
-                    lblDateTop.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker), Support.StringTable2.GetString(22572))
+                    lblDateTop.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.dtpDate), Support.StringTable2.GetString(22572))
                     lblDateTop.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256720))
                 End If
             End If
-            bShow = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox)
+            bShow = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate)
             If bShow Then
-                lblDateBottom.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker), Support.StringTable2.GetString(22572))
+                lblDateBottom.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.dtpDate), Support.StringTable2.GetString(22572))
                 lblDateBottom.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256724))
             End If
             frmDetails = Support.InvoiceDetailFormHolder.Form
@@ -206,14 +206,14 @@ Partial Public Class arReceiptTaxA404
         lblCompanyName.Text = "" & Support.RecordStore.Product.CompanyName
         ' This runs after both branches, so a blank receipt still shows the company, receipt
         ' numbers and contacts.
-        lReceiptType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
+        lReceiptType = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cboReceiptType)
         ' The receipt type chooses the prefix of the top number. The bottom number always uses
         ' one prefix.
         bShow = lReceiptType = Support.ResourceReader.ReadInt32(256728)
         If bShow Then
-            lblReceiptNumberTop.Text = Support.StringTable2.GetString(323279) & Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & Support.StringTable2.GetString(10647)
+            lblReceiptNumberTop.Text = Support.StringTable2.GetString(323279) & Support.ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & Support.StringTable2.GetString(10647)
         Else
-            lblReceiptNumberTop.Text = Support.StringTable2.GetString(295544) & Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & Support.StringTable2.GetString(10647)
+            lblReceiptNumberTop.Text = Support.StringTable2.GetString(295544) & Support.ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & Support.StringTable2.GetString(10647)
         End If
         ' Because this runs after both branches, it refills the contact box that the blank
         ' branch cleared.
@@ -225,7 +225,7 @@ Partial Public Class arReceiptTaxA404
         Else
             txtAlternateContact.Text = "" & Support.SelfHolder042.Invoke(Support.RecordStore.Product.ContactLine)
         End If
-        lblReceiptNumberBottom.Text = Support.StringTable2.GetString(326240) & Support.ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & Support.StringTable2.GetString(10647)
+        lblReceiptNumberBottom.Text = Support.StringTable2.GetString(326240) & Support.ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & Support.StringTable2.GetString(10647)
     End Sub
 
 End Class

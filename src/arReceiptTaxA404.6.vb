@@ -140,7 +140,7 @@ Partial Public Class arReceiptTaxA404
 		' and LogoFile passes and chkShowLogo is checked. Otherwise the code falls back to the
 		' file from string 295691, then to LogoImageHolder.LogoImage.
 		If SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)) Then
-			If BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox) Then
+			If BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
 				InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
 				Holder009.Apply(picLogo, ResourceReader.ReadInt32(256988) <> 0)
 				' In this path only, AssetHolder2 is applied instead of RouteHolder. The four
@@ -222,11 +222,11 @@ Partial Public Class arReceiptTaxA404
 		' The phones follow the same three-way pattern. Both phones are joined by the 130359
 		' separator, and a single phone is used alone.
 		phoneText = String.Empty
-		If If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(257208) <> 0) = ResourceReader.ReadInt32(257212), 1, 0) = ResourceReader.ReadInt32(257216) And If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257220) <> 0) = ResourceReader.ReadInt32(257224), 1, 0) = ResourceReader.ReadInt32(257228) Then
-			phoneText = SharedHolder138.Invoke("", RecordStore.Product.Phone, StringTable2.GetString(130359), RecordStore.Product.Phone2)
-		ElseIf If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(257232) <> 0) = ResourceReader.ReadInt32(257236), 1, 0) = ResourceReader.ReadInt32(257240) And SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257244) <> 0) = ResourceReader.ReadInt32(257248) Then
-			phoneText = DayHolder.Invoke("", RecordStore.Product.Phone)
-		ElseIf SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(257252) <> 0) = ResourceReader.ReadInt32(257256) And If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257260) <> 0) = ResourceReader.ReadInt32(257264), 1, 0) = ResourceReader.ReadInt32(257268) Then
+		If If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(257208) <> 0) = ResourceReader.ReadInt32(257212), 1, 0) = ResourceReader.ReadInt32(257216) And If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257220) <> 0) = ResourceReader.ReadInt32(257224), 1, 0) = ResourceReader.ReadInt32(257228) Then
+			phoneText = SharedHolder138.Invoke("", RecordStore.Product.Phone1, StringTable2.GetString(130359), RecordStore.Product.Phone2)
+		ElseIf If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(257232) <> 0) = ResourceReader.ReadInt32(257236), 1, 0) = ResourceReader.ReadInt32(257240) And SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257244) <> 0) = ResourceReader.ReadInt32(257248) Then
+			phoneText = DayHolder.Invoke("", RecordStore.Product.Phone1)
+		ElseIf SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(257252) <> 0) = ResourceReader.ReadInt32(257256) And If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257260) <> 0) = ResourceReader.ReadInt32(257264), 1, 0) = ResourceReader.ReadInt32(257268) Then
 			phoneText = DayHolder.Invoke("", RecordStore.Product.Phone2)
 		End If
 
@@ -279,50 +279,50 @@ Partial Public Class arReceiptTaxA404
 
 		' This reads the finished address back from txtAddress and appends the phones, so it must
 		' stay after the address is built. With no phones the address is left alone.
-		If If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(257416) <> 0) = ResourceReader.ReadInt32(257420), 1, 0) = ResourceReader.ReadInt32(257424) Or If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257428) <> 0) = ResourceReader.ReadInt32(257432), 1, 0) = ResourceReader.ReadInt32(257436) Then
+		If If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(257416) <> 0) = ResourceReader.ReadInt32(257420), 1, 0) = ResourceReader.ReadInt32(257424) Or If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(257428) <> 0) = ResourceReader.ReadInt32(257432), 1, 0) = ResourceReader.ReadInt32(257436) Then
 			ProtectedSelfHolder040.Apply(txtAddress, InstanceHolder095.Invoke(TextConverter.Apply(txtAddress), StringTable2.GetString(130359), phoneText))
 		End If
-		ProtectedSelfHolder040.Apply(txtTaxId, DayHolder.Invoke("", RecordStore.Product.TaxNumber))
+		ProtectedSelfHolder040.Apply(txtTaxId, DayHolder.Invoke("", RecordStore.Product.TaxId))
 
 		With ReportContext.ActiveDocument.InvoiceDetail
 			' The same invoice number feeds both the text and the barcode. The barcode's
 			' visibility is decided further down by chkPrintBarcode.
-			ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(._invoiceIdTextBox)))
-			ClosingHolder.Apply(bcInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(._invoiceIdTextBox)))
+			ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
+			ClosingHolder.Apply(bcInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
 			ProtectedSelfHolder040.Apply(txtControlNumber, SelfHolder042.Invoke(Holder045.Apply(.txtControlNo)))
 			' The order number is printed only when this test on txtOrderNo passes. Otherwise it
 			' is cleared so earlier text does not remain.
-			If SlotHolder078.Invoke(PloverHolder.Apply(.txtPONumber), ResourceReader.ReadInt32(257440), ResourceReader.ReadInt32(257444) <> 0) Then
-				ProtectedSelfHolder040.Apply(txtOrderNumber, SelfHolder042.Invoke(Holder045.Apply(.txtPONumber)))
+			If SlotHolder078.Invoke(PloverHolder.Apply(.txtOrderNo), ResourceReader.ReadInt32(257440), ResourceReader.ReadInt32(257444) <> 0) Then
+				ProtectedSelfHolder040.Apply(txtOrderNumber, SelfHolder042.Invoke(Holder045.Apply(.txtOrderNo)))
 			Else
 				ProtectedSelfHolder040.Apply(txtOrderNumber, "")
 			End If
 			ProtectedSelfHolder040.Apply(txtSellerCode, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(.txtSellerCode))))
-			ProtectedSelfHolder040.Apply(txtSellerName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(._employeeNameTextBox))))
+			ProtectedSelfHolder040.Apply(txtSellerName, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(.txtSellerName))))
 			ProtectedSelfHolder040.Apply(txtWarehouse, DayHolder.Invoke("", Holder045.Apply(.txtWarehouseName)))
 			' txtReference is set only when this test on the seller code passes. Otherwise it
 			' keeps its previous text.
 			If SlotHolder078.Invoke(PloverHolder.Apply(.txtSellerCode), ResourceReader.ReadInt32(257448), ResourceReader.ReadInt32(257452) <> 0) Then
 				' The reference is taken from the window's txtAddress, not from a reference field.
-				ProtectedSelfHolder040.Apply(txtReference, Holder045.Apply(._addressTextBox))
+				ProtectedSelfHolder040.Apply(txtReference, Holder045.Apply(.txtAddress))
 			End If
-			ProtectedSelfHolder040.Apply(txtPaymentTerms, DayHolder.Invoke("", Holder045.Apply(._conditionTextBox)))
-			ProtectedSelfHolder040.Apply(txtCurrency, DayHolder.Invoke("", Holder045.Apply(.CurrencyComboBox)))
+			ProtectedSelfHolder040.Apply(txtPaymentTerms, DayHolder.Invoke("", Holder045.Apply(.txtPaymentTermsDesc)))
+			ProtectedSelfHolder040.Apply(txtCurrency, DayHolder.Invoke("", Holder045.Apply(.txtCurrencyDesc)))
 			' The due date goes through more conversion steps than the delivery date below. Both
 			' use a date format read from resources.
-			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(._dateDuePicker)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
-			ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(.dtpShipDate), CType(ResourceReader.ReadInt32(257460), DateFormat))))
-			ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(._remarkTextBox)))
+			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(.dtpDueDate)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
+			ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(.dtpDeliveryDate), CType(ResourceReader.ReadInt32(257460), DateFormat))))
+			ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(.txtNotes)))
 			' Both branches set visibility explicitly, so the state never carries over from a
 			' previous receipt.
-			If BoolConverter.Apply(._printBarcodeCheckBox) Then
+			If BoolConverter.Apply(.chkPrintBarcode) Then
 				Holder009.Apply(bcInvoiceNumber, ResourceReader.ReadInt32(257464) <> 0)
 			Else
 				Holder009.Apply(bcInvoiceNumber, ResourceReader.ReadInt32(257468) <> 0)
 			End If
 			' The date value and its label are always shown or hidden together. Change both lines
 			' when changing either.
-			If BoolConverter.Apply(._dateDueCheckBox) Then
+			If BoolConverter.Apply(.chkDueDate) Then
 				Holder009.Apply(txtDueDate, ResourceReader.ReadInt32(257472) <> 0)
 				Holder009.Apply(lblDueDate, ResourceReader.ReadInt32(257476) <> 0)
 			Else
@@ -330,7 +330,7 @@ Partial Public Class arReceiptTaxA404
 				Holder009.Apply(lblDueDate, ResourceReader.ReadInt32(257484) <> 0)
 			End If
 			' This uses the same pairing as the due date, controlled by chkDeliveryDate.
-			If BoolConverter.Apply(.chkShowDeliveryDate) Then
+			If BoolConverter.Apply(.chkDeliveryDate) Then
 				Holder009.Apply(txtDeliveryDate, ResourceReader.ReadInt32(257488) <> 0)
 				Holder009.Apply(lblDeliveryDate, ResourceReader.ReadInt32(257492) <> 0)
 			Else
