@@ -15,7 +15,7 @@ Partial Public Class arReceiptTaxA405
             .Orientation = CType(ResourceReader.ReadInt32(260256), PageOrientation)
             ' PaperKind is set only for these three printer types; any other index keeps the
             ' current paper. Height and width are set only for IMPRESIONFISCAL.
-            Select Case frmInvoiceDetail._paperSizeComboBox.SelectedIndex
+            Select Case frmInvoiceDetail.CmbPrinterType.SelectedIndex
                 Case enumPunterType.Horizontal
                     .PaperKind = CType(ResourceReader.ReadInt32(260260), PaperKind)
                 Case enumPunterType.Fiscal
@@ -58,7 +58,7 @@ Partial Public Class arReceiptTaxA405
         Me.TxtUnidProd.Text = ""
         Me.TxtCodProd.Text = ""
         Me.TxtTitulo.Text = StringTable2.GetString(232)
-        Me.LblReferencia.Text = frmInvoiceDetail._referenceDocTextBox.Text.Trim()
+        Me.LblReferencia.Text = frmInvoiceDetail.TxtReferencia.Text.Trim()
     End Sub
 
     Private Sub FormatDetailRow(ByVal sender As Object, ByVal e As EventArgs) Handles DetailSection.Format
@@ -66,41 +66,41 @@ Partial Public Class arReceiptTaxA405
 
         'PRODUCTOS
         With frmInvoiceDetail
-            Me.TxtCodProd.Text = Trim(CStr(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260280)).Value))
-            Me.TxtDescProd.Text = Trim(CStr(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260284)).Value))
-            Me.TxtCantProd.Text = Format(CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260288)).Value), StringTable2.GetString(9062))
-            Me.TxtUnidProd.Text = Trim(CStr(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260292)).Value))
+            Me.TxtCodProd.Text = Trim(CStr(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260280)).Value))
+            Me.TxtDescProd.Text = Trim(CStr(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260284)).Value))
+            Me.TxtCantProd.Text = Format(CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260288)).Value), StringTable2.GetString(9062))
+            Me.TxtUnidProd.Text = Trim(CStr(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260292)).Value))
             ' The extra text is appended only when this cell is non-blank after trimming and
             ' ChkDetalleAdicional is checked.
-            If Trim(CStr(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260296)).Value)) <> "" Then
-                If ._chkPrintDescription.Checked Then Me.TxtDescProd.Text = Me.TxtDescProd.Text & StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260312)).Value))
+            If Trim(CStr(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260296)).Value)) <> "" Then
+                If .ChkDetalleAdicional.Checked Then Me.TxtDescProd.Text = Me.TxtDescProd.Text & StringTable2.GetString(130359) & Trim(CStr(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260312)).Value))
             End If
         End With
 
-        If frmInvoiceDetail._chkPrintMoney.Checked Then
+        If frmInvoiceDetail.ChkMostrarMontos.Checked Then
             With frmInvoiceDetail
-                Me.TxtMontoProd.Text = Format(CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260316)).Value), StringTable2.GetString(9062))
-                If frmInvoiceDetail.AmountRadioButton.Checked Then
-                    Me.TxtMontoIvaProd.Text = Format(CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260320)).Value), StringTable2.GetString(9062))
+                Me.TxtMontoProd.Text = Format(CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260316)).Value), StringTable2.GetString(9062))
+                If frmInvoiceDetail.ChkMontoIva.Checked Then
+                    Me.TxtMontoIvaProd.Text = Format(CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260320)).Value), StringTable2.GetString(9062))
                 Else
                     ' This tax text is not passed through the format string; CStr gives the full
                     ' computed value, which the next step reads back with CDbl.
-                    Me.TxtMontoIvaProd.Text = CStr(CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260324)).Value) * CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260328)).Value) / ResourceReader.ReadDouble(260332) * CDec(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260340)).Value))
+                    Me.TxtMontoIvaProd.Text = CStr(CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260324)).Value) * CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260328)).Value) / ResourceReader.ReadDouble(260332) * CDec(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260340)).Value))
                 End If
                 ' TxtMontoIvaProd must already be set by the branch above, because its text is
                 ' parsed back here. The row total is the cell value plus that tax, and the running
                 ' total then re-reads this formatted text, so it adds up the rounded amounts as
                 ' printed.
-                Me.TxtSumCant.Text = Format(CDbl(._dataGridView.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260344)).Value) + CDbl(Me.TxtMontoIvaProd.Text), StringTable2.GetString(9062))
+                Me.TxtSumCant.Text = Format(CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260344)).Value) + CDbl(Me.TxtMontoIvaProd.Text), StringTable2.GetString(9062))
             End With
 
             'SUMA TOTAL
             _runningTotal += CDbl(Me.TxtSumCant.Text)
         Else
             With frmInvoiceDetail
-                Me.TxtMontoProd.Text = .txtEmptyValue.Text
-                Me.TxtMontoIvaProd.Text = .txtEmptyValue.Text
-                Me.TxtSumCant.Text = .txtEmptyValue.Text
+                Me.TxtMontoProd.Text = .TxtSinMonto.Text
+                Me.TxtMontoIvaProd.Text = .TxtSinMonto.Text
+                Me.TxtSumCant.Text = .TxtSinMonto.Text
             End With
         End If
         ' The row index advances once per formatted detail, so this handler must run exactly once

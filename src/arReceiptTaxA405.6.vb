@@ -40,14 +40,14 @@ Partial Public Class arReceiptTaxA405
             ' Every shown amount is parsed as a double and reformatted with the same format
             ' string, so all amount fields print alike. When amounts are hidden, each one
             ' shows the form's placeholder text and the words line is cleared.
-            If BoolConverter.Invoke(frmInvoiceDetailX._chkPrintMoney) Then
+            If BoolConverter.Invoke(frmInvoiceDetailX.chkShowAmounts) Then
 
-                ProtectedSelfHolder040.Invoke(Me.txtAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX._grandTotalTextBox)), StringTable2.GetString(9062)))
-                ProtectedSelfHolder040.Invoke(Me.txtDeduction1, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX._discountTextBox)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(Me.txtAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX.txtAmount)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(Me.txtDeduction1, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX.txtDiscountAmount)), StringTable2.GetString(9062)))
                 ' Caption is set the same way whether or not amounts are shown, so the
                 ' currency always appears.
-                TextSetter.Invoke(Me.lblAmountCaption, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(frmInvoiceDetailX.CurrencyComboBox), StringTable2.GetString(10647)))
-                ProtectedSelfHolder040.Invoke(Me.txtDeduction2, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX.txtOtherDeduction)), StringTable2.GetString(9062)))
+                TextSetter.Invoke(Me.lblAmountCaption, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(frmInvoiceDetailX.txtCurrency), StringTable2.GetString(10647)))
+                ProtectedSelfHolder040.Invoke(Me.txtDeduction2, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX.txtDeduction2)), StringTable2.GetString(9062)))
                 ProtectedSelfHolder040.Invoke(Me.txtDeduction3, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX.txtOtherDeduction)), StringTable2.GetString(9062)))
 
                 ' Net amount is computed from the receipt's own deduction fields, not from the
@@ -55,20 +55,20 @@ Partial Public Class arReceiptTaxA405
                 ' line. Only this payment type subtracts the third deduction. With an amount
                 ' of 1000 and deductions of 50, 20 and 10, the net is 920 here and 930
                 ' otherwise, even though the third deduction is still printed.
-                If ReceiptHolder.Invoke(frmInvoiceDetailX._paymentTypeComboBox) = ConstantTable.ReadInt32(260360) Then
-                    ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX._grandTotalTextBox)) _
+                If ReceiptHolder.Invoke(frmInvoiceDetailX.cboPaymentType) = ConstantTable.ReadInt32(260360) Then
+                    ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX.txtAmount)) _
                         - DoubleConverter.Execute(TextConverter.Invoke(Me.txtDeduction1)) _
                         - DoubleConverter.Execute(TextConverter.Invoke(Me.txtDeduction2)) _
                         - DoubleConverter.Execute(TextConverter.Invoke(Me.txtDeduction3)), StringTable2.GetString(9062)))
                 Else
-                    ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX._grandTotalTextBox)) _
+                    ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX.txtAmount)) _
                         - DoubleConverter.Execute(TextConverter.Invoke(Me.txtDeduction1)) _
                         - DoubleConverter.Execute(TextConverter.Invoke(Me.txtDeduction2)), StringTable2.GetString(9062)))
                 End If
 
                 ' Total comes straight from the form's total field and is not derived from the
                 ' net amount above.
-                ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX._grandTotalTextBox)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(frmInvoiceDetailX.txtTotalAmount)), StringTable2.GetString(9062)))
                 ' Amount in words is built from the total text already on the receipt, so
                 ' txtTotalAmount must be set first. The words therefore use the formatted
                 ' value, not the form's raw input.
@@ -76,18 +76,18 @@ Partial Public Class arReceiptTaxA405
 
             Else
 
-                ProtectedSelfHolder040.Invoke(Me.txtAmount, Holder045.Invoke(frmInvoiceDetailX.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(Me.txtDeduction1, Holder045.Invoke(frmInvoiceDetailX.txtEmptyValue))
-                TextSetter.Invoke(Me.lblAmountCaption, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(frmInvoiceDetailX.CurrencyComboBox), StringTable2.GetString(10647)))
-                ProtectedSelfHolder040.Invoke(Me.txtDeduction2, Holder045.Invoke(frmInvoiceDetailX.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(Me.txtDeduction3, Holder045.Invoke(frmInvoiceDetailX.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(Me.txtNetAmount, Holder045.Invoke(frmInvoiceDetailX.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, Holder045.Invoke(frmInvoiceDetailX.txtEmptyValue))
+                ProtectedSelfHolder040.Invoke(Me.txtAmount, Holder045.Invoke(frmInvoiceDetailX.txtPlaceholder))
+                ProtectedSelfHolder040.Invoke(Me.txtDeduction1, Holder045.Invoke(frmInvoiceDetailX.txtPlaceholder))
+                TextSetter.Invoke(Me.lblAmountCaption, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(frmInvoiceDetailX.txtCurrency), StringTable2.GetString(10647)))
+                ProtectedSelfHolder040.Invoke(Me.txtDeduction2, Holder045.Invoke(frmInvoiceDetailX.txtPlaceholder))
+                ProtectedSelfHolder040.Invoke(Me.txtDeduction3, Holder045.Invoke(frmInvoiceDetailX.txtPlaceholder))
+                ProtectedSelfHolder040.Invoke(Me.txtNetAmount, Holder045.Invoke(frmInvoiceDetailX.txtPlaceholder))
+                ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, Holder045.Invoke(frmInvoiceDetailX.txtPlaceholder))
                 ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, "")
 
             End If
 
-            If BoolConverter.Invoke(frmInvoiceDetailX._chkPrintDescription) Then
+            If BoolConverter.Invoke(frmInvoiceDetailX.chkShowNotes) Then
                 ProtectedSelfHolder040.Invoke(Me.txtNotes, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(frmInvoiceDetailX._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
                 ProtectedSelfHolder040.Invoke(Me.txtNotes, "")
@@ -134,8 +134,8 @@ Partial Public Class arReceiptTaxA405
 
             If RecordStore.Product.ShowDate Then
                 ' Date needs both the product setting and the form's own checkbox.
-                If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox) Then
-                    TextSetter.Invoke(Me.lblDate, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker), StringTable2.GetString(22572)))
+                If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowDate) Then
+                    TextSetter.Invoke(Me.lblDate, SlotHolder026.Execute(InstanceHolder115.Invoke(ReportContext.ActiveDocument.InvoiceDetail.dtpDate), StringTable2.GetString(22572)))
                     Holder0452.Invoke(Me.lblDate, SharedHolder015.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(260408)))
                 End If
             End If
@@ -148,14 +148,14 @@ Partial Public Class arReceiptTaxA405
 
         ' Received-from caption wording depends on the payment type. The payer name itself
         ' comes from the same form field in every case.
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._paymentTypeComboBox)
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboPaymentType)
             Case ConstantTable.ReadInt32(260412)
                 TextSetter.Invoke(Me.lblReceivedFrom, InstanceHolder095.Execute(StringTable2.GetString(323279), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPayer), StringTable2.GetString(10647)))
             Case Else
                 TextSetter.Invoke(Me.lblReceivedFrom, InstanceHolder095.Execute(StringTable2.GetString(295544), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPayer), StringTable2.GetString(10647)))
         End Select
 
-        ProtectedSelfHolder040.Invoke(Me.txtTaxId, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Product.TaxNumber)))
+        ProtectedSelfHolder040.Invoke(Me.txtTaxId, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Product.TaxId)))
         TextSetter.Invoke(Me.lblPayerCaption, InstanceHolder095.Execute(StringTable2.GetString(326240), Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPayer), StringTable2.GetString(10647)))
 
     End Sub

@@ -18,12 +18,12 @@ Partial Public Class arReceiptTaxA405
         ' The checkbox is turned into 1 or 0 and compared with a value read at run time. The
         ' result chooses the branch: fixed titles from the string table, or the title typed into
         ' txtCopyTitle. From here on, flag and check are reused as scratch booleans.
-        Dim flag As Boolean = If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(260416)
+        Dim flag As Boolean = If(BoolConverter.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.chkOriginal), 1, 0) = ResourceReader.ReadInt32(260416)
         If flag Then
             ' The case labels are offsets from the copy number, not copy numbers. A copy number
             ' that gives an offset outside 0 to 5 matches no case, so title, subtitle, copy note
             ' and font keep their previous values.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboCopy) - ResourceReader.ReadInt32(260420)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.numCopy) - ResourceReader.ReadInt32(260420)
                 Case 0
                     TextSetter.Apply(txtTitle, StringTable2.GetString(62000))
                     ' Every copy uses the same font family string. Each case reads its own size
@@ -74,16 +74,16 @@ Partial Public Class arReceiptTaxA405
         Else
             ' The base is read from a different slot than in the first branch. Do not assume both
             ' branches subtract the same number.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail.cboCopy) - ResourceReader.ReadInt32(260516)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.numCopy) - ResourceReader.ReadInt32(260516)
                 Case 0
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260520), ResourceReader.ReadInt32(260524)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260528)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260532))
                 Case 1
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260536), ResourceReader.ReadInt32(260540)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326111))
@@ -98,21 +98,21 @@ Partial Public Class arReceiptTaxA405
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260552), ResourceReader.ReadInt32(260556)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260560))
                 Case 3
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260564), ResourceReader.ReadInt32(260568)))
                     ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260572)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260576))
                 Case 4
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260580), ResourceReader.ReadInt32(260584)))
                     ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260588)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260592))
                 Case 5
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260596), ResourceReader.ReadInt32(260600)))
@@ -123,19 +123,19 @@ Partial Public Class arReceiptTaxA405
 
         ' lblOrderNo is only changed when the test holds. Nothing here sets it back, so its state
         ' carries over to later passes.
-        flag = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber), "", ResourceReader.ReadInt32(260612) <> 0) = ResourceReader.ReadInt32(260616)
+        flag = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNumber), "", ResourceReader.ReadInt32(260612) <> 0) = ResourceReader.ReadInt32(260616)
         If flag Then Holder009.Apply(lblOrderNo, ResourceReader.ReadInt32(260620) <> 0)
         ' VB And does not short-circuit. The txtReference comparison runs even when _loadTokenId
         ' does not match, and comparison binds tighter than And, so this reads as (token test) And
         ' (reference test).
-        flag = _loadTokenId = ResourceReader.ReadInt32(260624) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox)), "", ResourceReader.ReadInt32(260628) <> 0) = ResourceReader.ReadInt32(260632), 1, 0) = ResourceReader.ReadInt32(260636))
+        flag = _loadTokenId = ResourceReader.ReadInt32(260624) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference)), "", ResourceReader.ReadInt32(260628) <> 0) = ResourceReader.ReadInt32(260632), 1, 0) = ResourceReader.ReadInt32(260636))
         If flag Then
-            TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox))
+            TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference))
         Else
             ' txtReference2 is only used when the first test fails. If this test fails as well,
             ' txtDocumentRef keeps its earlier text.
-            flag = If(_loadTokenId = ResourceReader.ReadInt32(260640), 1, 0) = ResourceReader.ReadInt32(260644) And If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtReference2)), "", ResourceReader.ReadInt32(260648) <> 0) = ResourceReader.ReadInt32(260652), 1, 0) = ResourceReader.ReadInt32(260656)
-            If flag Then TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtReference2))
+            flag = If(_loadTokenId = ResourceReader.ReadInt32(260640), 1, 0) = ResourceReader.ReadInt32(260644) And If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference2)), "", ResourceReader.ReadInt32(260648) <> 0) = ResourceReader.ReadInt32(260652), 1, 0) = ResourceReader.ReadInt32(260656)
+            If flag Then TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference2))
         End If
 
         ' The same DayHolder combination is built again when the picture is loaded. A change to
@@ -143,7 +143,7 @@ Partial Public Class arReceiptTaxA405
         flag = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim check As Boolean
         If flag Then
-            check = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            check = BoolConverter.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
             If check Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(260660) <> 0)
@@ -206,7 +206,7 @@ Partial Public Class arReceiptTaxA405
         ' phoneText starts empty. If none of the three tests below holds, it stays empty, and the
         ' address line still ends with its separator followed by nothing.
         phoneText = String.Empty
-        check = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(260748)
+        check = If(RecordStore.Product.UseShortLabels, 1, 0) = ResourceReader.ReadInt32(260748)
         If check Then
             ' The three tests combine the same Phone and Fax comparisons in different ways: both
             ' present, phone only, fax only. They are meant to exclude each other, so only one
@@ -258,7 +258,7 @@ Partial Public Class arReceiptTaxA405
 
         ' Chooses among three address layouts. The short-label branch also compares City with a
         ' table string and picks its separators from that.
-        check = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(260944)
+        check = If(RecordStore.Product.UseShortLabels, 1, 0) = ResourceReader.ReadInt32(260944)
         If check Then
             flag = SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(260948) <> 0) = ResourceReader.ReadInt32(260952)
             If flag Then
@@ -319,44 +319,44 @@ Partial Public Class arReceiptTaxA405
 
         ' All client, order and date fields below are read from the open invoice screen. It must
         ' exist when the report formats.
-        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
+        invoiceForm = ReportContext.ActiveDocument.frmInvoiceDetail
+        ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
         ' txtClientRepeat gets the same client text through ClosingHolder rather than
         ' ProtectedSelfHolder040.
-        ClosingHolder.Apply(txtClientRepeat, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
-        ProtectedSelfHolder040.Apply(txtOrderNo, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtPONumber)))
+        ClosingHolder.Apply(txtClientRepeat, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
+        ProtectedSelfHolder040.Apply(txtOrderNo, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtOrderNumber)))
         ' The customer code is cleared explicitly when the test fails. This keeps a code from an
         ' earlier pass from staying on the page.
-        check = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm._customerIdTextBox), ResourceReader.ReadInt32(261112), ResourceReader.ReadInt32(261116) <> 0)
+        check = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm.txtCustomerCode), ResourceReader.ReadInt32(261112), ResourceReader.ReadInt32(261116) <> 0)
         If check Then
-            ProtectedSelfHolder040.Apply(txtClientCode, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerIdTextBox)))
+            ProtectedSelfHolder040.Apply(txtClientCode, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtCustomerCode)))
         Else
             ProtectedSelfHolder040.Apply(txtClientCode, "")
         End If
-        ProtectedSelfHolder040.Apply(txtClientCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerProvinceTextBox))))
-        ProtectedSelfHolder040.Apply(txtClientZip, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm._postCodeTextBox))))
-        ProtectedSelfHolder040.Apply(txtClientStreet, DayHolder.Invoke("", Holder045.Apply(invoiceForm._addressTextBox)))
+        ProtectedSelfHolder040.Apply(txtClientCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClientCity))))
+        ProtectedSelfHolder040.Apply(txtClientZip, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClientZip))))
+        ProtectedSelfHolder040.Apply(txtClientStreet, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtStreet)))
         ' txtClientAddress is only written when this test on the city box holds. Unlike the
         ' customer code, it is not cleared otherwise.
-        check = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm._customerProvinceTextBox), ResourceReader.ReadInt32(261120), ResourceReader.ReadInt32(261124) <> 0)
-        If check Then ProtectedSelfHolder040.Apply(txtClientAddress, Holder045.Apply(invoiceForm._addressTextBox))
-        ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", Holder045.Apply(invoiceForm._customerTaxIdTextBox)))
-        ProtectedSelfHolder040.Apply(txtPaymentTerms, DayHolder.Invoke("", Holder045.Apply(invoiceForm._conditionTextBox)))
+        check = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm.txtClientCity), ResourceReader.ReadInt32(261120), ResourceReader.ReadInt32(261124) <> 0)
+        If check Then ProtectedSelfHolder040.Apply(txtClientAddress, Holder045.Apply(invoiceForm.txtAddress))
+        ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtVatNo)))
+        ProtectedSelfHolder040.Apply(txtPaymentTerms, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTerms)))
         ' The due date goes through more conversions before formatting than the delivery date
         ' does. Each one formats with its own argument read at run time.
-        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm._dateDuePicker)))), ResourceReader.ReadInt32(261128))))
-        ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpShipDate), ResourceReader.ReadInt32(261132))))
-        ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", Holder045.Apply(invoiceForm._remarkTextBox)))
+        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate)))), ResourceReader.ReadInt32(261128))))
+        ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDeliveryDate), ResourceReader.ReadInt32(261132))))
+        ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtRemarks)))
 
         ' Each checkbox chooses between two flags read at run time. The true and false branches
         ' read different slots, so both slots must be kept in step.
-        check = BoolConverter.Apply(invoiceForm.chkShowCustomer)
+        check = BoolConverter.Apply(invoiceForm.chkShowClient)
         If check Then
             Holder009.Apply(txtClientRepeat, ResourceReader.ReadInt32(261136) <> 0)
         Else
             Holder009.Apply(txtClientRepeat, ResourceReader.ReadInt32(261140) <> 0)
         End If
-        check = BoolConverter.Apply(invoiceForm._dateDueCheckBox)
+        check = BoolConverter.Apply(invoiceForm.chkShowDueDate)
         ' The label and its value box follow the same checkbox, so they always change together.
         If check Then
             Holder009.Apply(txtDueDate, ResourceReader.ReadInt32(261144) <> 0)
