@@ -11,7 +11,7 @@ Partial Public Class arReceiptTaxA406
 	Private Sub HandleDetailFormat(sender As Object, e As EventArgs) Handles DetailBand.Format
 
 		fldDescription.Text = Mid(rsData.Get_Fields("description"), 1, 50)
-		If Not frmInvoiceDetail.blnOutofPage Then
+		If Not frmInvoiceDetail.InstancePtr.blnOutofPage Then
 			fldAmt.Text = Format(rsData.Get_Fields_Double("Amount"), "0.00")
 			If rsData.Get_Fields_Double("amount") < 0 Then
 				' Left is in inches: 2400 twips / 1440 ≈ 1.67 in, indenting credits past the

@@ -34,40 +34,40 @@ Partial Public Class arReceiptTaxA406
             detailForm = ReportContext.ActiveDocument.Current
             ' A detailed line shows formatted amounts. Otherwise each amount shows the form's
             ' empty text and the words are blanked.
-            condition = BoolConverter.Invoke(detailForm._chkShowDetail)
+            condition = BoolConverter.Invoke(detailForm.ChkDetailed)
             If condition Then
-                ProtectedSelfHolder040.Invoke(TxtGrossAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm._netTotalTextBox)), StringTable2.GetString(9062)))
-                ProtectedSelfHolder040.Invoke(TxtDiscount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm._discountTextBox)), StringTable2.GetString(9062)))
-                TextSetter.Invoke(LblDescription, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(detailForm.DescriptionTextBox), StringTable2.GetString(10647)))
-                ProtectedSelfHolder040.Invoke(TxtTax1, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm._vatTextBox)), StringTable2.GetString(9062)))
-                ProtectedSelfHolder040.Invoke(TxtTax2, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.txtOtherTaxAmount)), StringTable2.GetString(9062)))
-                condition = ReceiptHolder.Invoke(detailForm.cmbInvoiceType) = ResourceReader.ReadInt32(263996)
+                ProtectedSelfHolder040.Invoke(TxtGrossAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.TxtGrossAmount)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(TxtDiscount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.TxtDiscountAmount)), StringTable2.GetString(9062)))
+                TextSetter.Invoke(LblDescription, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(detailForm.TxtDescription), StringTable2.GetString(10647)))
+                ProtectedSelfHolder040.Invoke(TxtTax1, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.TxtTax1)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(TxtTax2, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.TxtTax2Amount)), StringTable2.GetString(9062)))
+                condition = ReceiptHolder.Invoke(detailForm.CboType) = ResourceReader.ReadInt32(263996)
                 If condition Then
                     ' The net amount is worked from the text already written to the discount and
                     ' tax boxes, so those boxes must be filled first. For example, gross 1000,
                     ' discount 50, tax 1 30 and tax 2 20 give 900 on this invoice type.
-                    ProtectedSelfHolder040.Invoke(TxtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm._netTotalTextBox)) - DoubleConverter.Execute(TextConverter.Invoke(TxtDiscount)) - DoubleConverter.Execute(TextConverter.Invoke(TxtTax1)) - DoubleConverter.Execute(TextConverter.Invoke(TxtTax2)), StringTable2.GetString(9062)))
+                    ProtectedSelfHolder040.Invoke(TxtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.TxtGrossAmount)) - DoubleConverter.Execute(TextConverter.Invoke(TxtDiscount)) - DoubleConverter.Execute(TextConverter.Invoke(TxtTax1)) - DoubleConverter.Execute(TextConverter.Invoke(TxtTax2)), StringTable2.GetString(9062)))
                 Else
                     ' On any other type, tax 2 is shown but not subtracted, so the same figures
                     ' give 920.
-                    ProtectedSelfHolder040.Invoke(TxtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm._netTotalTextBox)) - DoubleConverter.Execute(TextConverter.Invoke(TxtDiscount)) - DoubleConverter.Execute(TextConverter.Invoke(TxtTax1)), StringTable2.GetString(9062)))
+                    ProtectedSelfHolder040.Invoke(TxtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.TxtGrossAmount)) - DoubleConverter.Execute(TextConverter.Invoke(TxtDiscount)) - DoubleConverter.Execute(TextConverter.Invoke(TxtTax1)), StringTable2.GetString(9062)))
                 End If
-                ProtectedSelfHolder040.Invoke(TxtTotal, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm._grandTotalTextBox)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(TxtTotal, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(detailForm.TxtTotal)), StringTable2.GetString(9062)))
                 ' The words are built from the formatted total text rather than the form value, so
                 ' they follow whatever the total format shows. This must run after the total is
                 ' set.
                 ProtectedSelfHolder040.Invoke(TxtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Execute(DoubleConverter.Execute(TextConverter.Invoke(TxtTotal)))))
             Else
-                ProtectedSelfHolder040.Invoke(TxtGrossAmount, Holder045.Invoke(detailForm.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(TxtDiscount, Holder045.Invoke(detailForm.txtEmptyValue))
-                TextSetter.Invoke(LblDescription, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(detailForm.DescriptionTextBox), StringTable2.GetString(10647)))
-                ProtectedSelfHolder040.Invoke(TxtTax1, Holder045.Invoke(detailForm.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(TxtTax2, Holder045.Invoke(detailForm.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(TxtNetAmount, Holder045.Invoke(detailForm.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(TxtTotal, Holder045.Invoke(detailForm.txtEmptyValue))
+                ProtectedSelfHolder040.Invoke(TxtGrossAmount, Holder045.Invoke(detailForm.TxtEmpty))
+                ProtectedSelfHolder040.Invoke(TxtDiscount, Holder045.Invoke(detailForm.TxtEmpty))
+                TextSetter.Invoke(LblDescription, InstanceHolder095.Execute(StringTable2.GetString(295484), Holder045.Invoke(detailForm.TxtDescription), StringTable2.GetString(10647)))
+                ProtectedSelfHolder040.Invoke(TxtTax1, Holder045.Invoke(detailForm.TxtEmpty))
+                ProtectedSelfHolder040.Invoke(TxtTax2, Holder045.Invoke(detailForm.TxtEmpty))
+                ProtectedSelfHolder040.Invoke(TxtNetAmount, Holder045.Invoke(detailForm.TxtEmpty))
+                ProtectedSelfHolder040.Invoke(TxtTotal, Holder045.Invoke(detailForm.TxtEmpty))
                 ProtectedSelfHolder040.Invoke(TxtAmountInWords, "")
             End If
-            condition = BoolConverter.Invoke(detailForm._printRemarkCheckBox)
+            condition = BoolConverter.Invoke(detailForm.ChkRemark)
             If condition Then
                 ProtectedSelfHolder040.Invoke(TxtRemark, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(detailForm._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
@@ -126,7 +126,7 @@ Partial Public Class arReceiptTaxA406
             End If
             detailForm = InvoiceDetailFormHolder.Form
         End If
-        TextSetter.Invoke(LblHeader, DayHolder.Execute("", RecordStore.Product.HeaderText1))
+        TextSetter.Invoke(LblHeader, DayHolder.Execute("", RecordStore.Product.HeaderText))
         ' The type is read again from the current document because the detail form is assigned
         ' only in the other branch.
         typeIndex = ReceiptHolder.Invoke(ReportContext.ActiveDocument.Current.CboType)

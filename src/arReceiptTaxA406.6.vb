@@ -17,13 +17,13 @@ Partial Public Class arReceiptTaxA406
         Dim f As frmInvoiceDetail
         ' The checkbox is turned into 1 or 0 and compared with a stored integer, so which
         ' Designation branch runs depends on that stored value and not only on the checkbox.
-        Dim g As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkTaxReceipt), 1, 0) = ResourceReader.ReadInt32(264052)
+        Dim g As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkTaxReceipt), 1, 0) = ResourceReader.ReadInt32(264052)
         Dim i As Boolean
 
         'Selon module
         If g Then
             'Designation
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._printFormatComboBox) - ResourceReader.ReadInt32(264056)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboModel) - ResourceReader.ReadInt32(264056)
                 ' The combo value minus a stored offset selects the case. A result outside 0 to 5
                 ' matches no case, so title, description, code and font are not set by this block
                 ' at all.
@@ -81,12 +81,12 @@ Partial Public Class arReceiptTaxA406
         Else
 
             'Designation
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._printFormatComboBox) - ResourceReader.ReadInt32(264152)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboModel) - ResourceReader.ReadInt32(264152)
                 ' In this branch every case except 2 takes the title from the form's
                 ' txtDesignation. Case 2 keeps the fixed title and description used in the other
                 ' branch.
                 Case 0
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264156), CType(ResourceReader.ReadInt32(264160), FontStyle)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
@@ -94,7 +94,7 @@ Partial Public Class arReceiptTaxA406
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264168), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 1
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264172), CType(ResourceReader.ReadInt32(264176), FontStyle)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326111))
@@ -109,7 +109,7 @@ Partial Public Class arReceiptTaxA406
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264196), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 3
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264200), CType(ResourceReader.ReadInt32(264204), FontStyle)))
@@ -117,7 +117,7 @@ Partial Public Class arReceiptTaxA406
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264212), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 4
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264216), CType(ResourceReader.ReadInt32(264220), FontStyle)))
@@ -125,7 +125,7 @@ Partial Public Class arReceiptTaxA406
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264228), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 5
-                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDesignation)))
+                    TextSetter.Invoke(txtPrestationTitleProduct, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDesignation)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264232), CType(ResourceReader.ReadInt32(264236), FontStyle)))
@@ -138,18 +138,18 @@ Partial Public Class arReceiptTaxA406
 
         ' lblReference is touched only when this test passes. Otherwise its visibility stays as
         ' the designer or an earlier format left it.
-        g = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox), "", ResourceReader.ReadInt32(264248) <> 0) = ResourceReader.ReadInt32(264252)
+        g = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference), "", ResourceReader.ReadInt32(264248) <> 0) = ResourceReader.ReadInt32(264252)
         If g Then Holder009.Invoke(lblReference, ResourceReader.ReadInt32(264256) <> 0)
 
         ' txtTitle is tried first and txtTitleAlt only when this test fails. If neither passes,
         ' txtReceiptTitle keeps its existing text. VB's And does not short-circuit, so both sides
         ' are always evaluated.
-        g = _reportKey = ResourceReader.ReadInt32(264260) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(264264) <> 0) = ResourceReader.ReadInt32(264268), 1, 0) = ResourceReader.ReadInt32(264272)
+        g = _reportKey = ResourceReader.ReadInt32(264260) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitle)), "", ResourceReader.ReadInt32(264264) <> 0) = ResourceReader.ReadInt32(264268), 1, 0) = ResourceReader.ReadInt32(264272)
         If g Then
-            TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
+            TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitle))
         Else
-            g = If(_reportKey = ResourceReader.ReadInt32(264276), 1, 0) = ResourceReader.ReadInt32(264280) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(264284) <> 0) = ResourceReader.ReadInt32(264288), 1, 0) = ResourceReader.ReadInt32(264292)
-            If g Then TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
+            g = If(_reportKey = ResourceReader.ReadInt32(264276), 1, 0) = ResourceReader.ReadInt32(264280) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitleAlt)), "", ResourceReader.ReadInt32(264284) <> 0) = ResourceReader.ReadInt32(264288), 1, 0) = ResourceReader.ReadInt32(264292)
+            If g Then TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitleAlt))
         End If
 
         ' The file name is built from DatabaseModule.MessageText plus the product's LogoFile. The
@@ -158,7 +158,7 @@ Partial Public Class arReceiptTaxA406
         If g Then
             ' Only the path where the product logo is printed leaves the four company text boxes
             ' at their designer values. Every other path sets them with InstanceHolder126.
-            i = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            i = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkPrintLogo)
             If i Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(264296) <> 0)
@@ -281,7 +281,7 @@ Partial Public Class arReceiptTaxA406
                 parts(ResourceReader.ReadInt32(264596)) = ""
                 parts(ResourceReader.ReadInt32(264600)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(264604)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(264608)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(264608)) = SelfHolder042.Call(RecordStore.Product.ZipCode)
                 parts(ResourceReader.ReadInt32(264612)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(264616)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(264620)) = StringTable2.GetString(69588)
@@ -296,7 +296,7 @@ Partial Public Class arReceiptTaxA406
                 parts(ResourceReader.ReadInt32(264640)) = ""
                 parts(ResourceReader.ReadInt32(264644)) = SelfHolder042.Call(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(264648)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(264652)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(264652)) = SelfHolder042.Call(RecordStore.Product.ZipCode)
                 parts(ResourceReader.ReadInt32(264656)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(264660)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(264664)) = StringTable2.GetString(69588)
@@ -310,7 +310,7 @@ Partial Public Class arReceiptTaxA406
             parts(ResourceReader.ReadInt32(264684)) = ""
             parts(ResourceReader.ReadInt32(264688)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(264692)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(264696)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
+            parts(ResourceReader.ReadInt32(264696)) = SelfHolder042.Call(RecordStore.Product.ZipCode)
             parts(ResourceReader.ReadInt32(264700)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(264704)) = SelfHolder042.Call(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(264708)) = StringTable2.GetString(69588)
@@ -326,15 +326,15 @@ Partial Public Class arReceiptTaxA406
         i = If(SlotHolder106.Call(RecordStore.Product.Email, "", ResourceReader.ReadInt32(264724) <> 0) = ResourceReader.ReadInt32(264728), 1, 0) = ResourceReader.ReadInt32(264732) Or If(SlotHolder106.Call(RecordStore.Product.Website, "", ResourceReader.ReadInt32(264736) <> 0) = ResourceReader.ReadInt32(264740), 1, 0) = ResourceReader.ReadInt32(264744)
         If i Then ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Call(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), webLine))
         ' The registration number is always written here, whichever logo path ran.
-        ProtectedSelfHolder040.Invoke(txtCompanyId, DayHolder.Call("", RecordStore.Product.RegistrationNo))
+        ProtectedSelfHolder040.Invoke(txtCompanyId, DayHolder.Call("", RecordStore.Product.RegistrationNumber))
 
         ' The form is taken once into f so each client field reads the same instance.
-        f = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Call(Holder045.Invoke(f._customerNameTextBox)))
+        f = ReportContext.ActiveDocument.frmInvoiceDetail
+        ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Call(Holder045.Invoke(f.txtClientName)))
         ' The client name goes into both the text box and lblClientName. Its visibility is decided
         ' separately by chkShowClientName below.
-        ClosingHolder.Invoke(lblClientName, SelfHolder042.Call(Holder045.Invoke(f._customerNameTextBox)))
-        ProtectedSelfHolder040.Invoke(txtReferenceValue, SelfHolder042.Call(Holder045.Invoke(f._referenceDocTextBox)))
+        ClosingHolder.Invoke(lblClientName, SelfHolder042.Call(Holder045.Invoke(f.txtClientName)))
+        ProtectedSelfHolder040.Invoke(txtReferenceValue, SelfHolder042.Call(Holder045.Invoke(f.txtReference)))
         ' The else branch clears txtCivility, so the field never keeps a value from an earlier
         ' format when the test fails.
         i = SlotHolder078.Call(PloverHolder.Invoke(f.cboCivility), ResourceReader.ReadInt32(264748), ResourceReader.ReadInt32(264752) <> 0)
@@ -343,25 +343,25 @@ Partial Public Class arReceiptTaxA406
         Else
             ProtectedSelfHolder040.Invoke(txtCivility, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(f._addressTextBox))))
-        ProtectedSelfHolder040.Invoke(txtClientAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(f._customerAmphurTextBox))))
-        ProtectedSelfHolder040.Invoke(txtClientZipCode, DayHolder.Call("", Holder045.Invoke(f._postCodeTextBox)))
+        ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(f.txtClientAddress))))
+        ProtectedSelfHolder040.Invoke(txtClientAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(f.txtClientAddress2))))
+        ProtectedSelfHolder040.Invoke(txtClientZipCode, DayHolder.Call("", Holder045.Invoke(f.txtClientZipCode)))
         ' The test reads f.txtClientAddress but the value written comes from f.txtAddress. When
         ' the test fails, txtAddressOther is not written and keeps its earlier text.
-        i = SlotHolder078.Call(PloverHolder.Invoke(f._addressTextBox), ResourceReader.ReadInt32(264756), ResourceReader.ReadInt32(264760) <> 0)
-        If i Then ProtectedSelfHolder040.Invoke(txtAddressOther, Holder045.Invoke(f._addressTextBox))
-        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Call("", Holder045.Invoke(f._customerProvinceTextBox)))
-        ProtectedSelfHolder040.Invoke(txtClientCountry, DayHolder.Call("", Holder045.Invoke(f.txtCountry)))
+        i = SlotHolder078.Call(PloverHolder.Invoke(f.txtClientAddress), ResourceReader.ReadInt32(264756), ResourceReader.ReadInt32(264760) <> 0)
+        If i Then ProtectedSelfHolder040.Invoke(txtAddressOther, Holder045.Invoke(f.txtAddress))
+        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Call("", Holder045.Invoke(f.txtClientCity)))
+        ProtectedSelfHolder040.Invoke(txtClientCountry, DayHolder.Call("", Holder045.Invoke(f.txtClientCountry)))
         ' The payment date passes through three conversions before formatting, while the receipt
         ' date below is formatted straight from its picker. Each uses its own stored DateFormat
         ' value.
-        ProtectedSelfHolder040.Invoke(txtPaymentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(f._datePaidPicker)))), CType(ResourceReader.ReadInt32(264764), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(f._dateInvoicePicker), CType(ResourceReader.ReadInt32(264768), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtPaymentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(f.dtpPaymentDate)))), CType(ResourceReader.ReadInt32(264764), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(f.dtpReceiptDate), CType(ResourceReader.ReadInt32(264768), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Call("", Holder045.Invoke(f.txtAmountInWords)))
 
         ' Each option checkbox sets visibility from one of two stored values, and for the dates
         ' the value and its label always change together.
-        i = BoolConverter.Invoke(f.chkShowCustomer)
+        i = BoolConverter.Invoke(f.chkShowClientName)
         If i Then
             Holder009.Invoke(lblClientName, ResourceReader.ReadInt32(264772) <> 0)
         Else
@@ -377,7 +377,7 @@ Partial Public Class arReceiptTaxA406
             Holder009.Invoke(lblPaymentDate, ResourceReader.ReadInt32(264792) <> 0)
         End If
 
-        i = BoolConverter.Invoke(f._dateInvoiceCheckBox)
+        i = BoolConverter.Invoke(f.chkShowReceiptDate)
         If i Then
             Holder009.Invoke(txtReceiptDate, ResourceReader.ReadInt32(264796) <> 0)
             Holder009.Invoke(lblReceiptDate, ResourceReader.ReadInt32(264800) <> 0)
