@@ -1,3 +1,5 @@
+Imports [Integer] = System.Int32
+Imports Support
 Partial Public Class arReceiptTaxA407
     Inherits DataDynamics.ActiveReports.ActiveReport
 
@@ -6,7 +8,7 @@ Partial Public Class arReceiptTaxA407
     Private WithEvents ConditionTextBox As DataDynamics.ActiveReports.TextBox
     Private WithEvents InvoiceIdTextBox As DataDynamics.ActiveReports.TextBox
 
-    Private Shared _defaultFlags As Integer
+    Private Shared _defaultFlags As [Integer]
 
     ''' <summary>
     ''' Each fetch adds 6 to the counter and ends the data once the counter passes _pageLimit. With
@@ -50,12 +52,12 @@ Partial Public Class arReceiptTaxA407
         oSetting.Margins.Right = DataDynamics.ActiveReports.ActiveReport.CmToInch(Support.ConstantTable.ReadSingle(267016))
         oSetting.Orientation = CType(Support.ConstantTable.ReadInt32(267020), DataDynamics.ActiveReports.Document.PageOrientation)
         ' A page type outside these three cases leaves PaperKind unchanged.
-        Select Case frmInvoiceDetail._paperSizeComboBox.SelectedIndex
-            Case Support.constPageSize.A4General
+        Select Case Configurations.Paper.getPageType
+            Case constPageSize.A4General
                 oSetting.PaperKind = CType(Support.ConstantTable.ReadInt32(267024), System.Drawing.Printing.PaperKind)
-            Case Support.constPageSize.A5Size
+            Case constPageSize.A5Size
                 oSetting.PaperKind = CType(Support.ConstantTable.ReadInt32(267028), System.Drawing.Printing.PaperKind)
-            Case Support.constPageSize.POSSize
+            Case constPageSize.POSSize
                 oSetting.PaperKind = CType(Support.ConstantTable.ReadInt32(267032), System.Drawing.Printing.PaperKind)
                 ' The POS size also sets an explicit width and height, both converted from
                 ' centimetres.
@@ -66,40 +68,40 @@ Partial Public Class arReceiptTaxA407
 
         ' The fields are blanked so that no design-time text prints on a field that receives no
         ' value.
-        Support.TextSetter.Invoke(TextField01, "")
-        Support.TextSetter.Invoke(TextField02, "")
-        Support.TextSetter.Invoke(TextField03, "")
-        Support.TextSetter.Invoke(NetDiscountTextBox, "")
-        Support.TextSetter.Invoke(TextField04, "")
-        Support.TextSetter.Invoke(TextField05, "")
-        Support.TextSetter.Invoke(TextField06, "")
-        Support.TextSetter.Invoke(ReferenceDocTextBox, "")
-        Support.TextSetter.Invoke(TextField07, "")
-        Support.TextSetter.Invoke(TextField08, "")
-        Support.TextSetter.Invoke(TextField09, "")
-        Support.TextSetter.Invoke(TextField10, "")
-        Support.TextSetter.Invoke(TextField11, "")
-        Support.TextSetter.Invoke(TextField12, "")
-        Support.TextSetter.Invoke(TextField13, "")
-        Support.TextSetter.Invoke(TextField14, "")
-        Support.TextSetter.Invoke(TextField15, "")
-        Support.TextSetter.Invoke(TextField16, "")
-        Support.TextSetter.Invoke(InvoiceIdTextBox, "")
-        Support.TextSetter.Invoke(TextField17, "")
-        Support.TextSetter.Invoke(TextField18, "")
-        Support.TextSetter.Invoke(TextField19, "")
-        Support.TextSetter.Invoke(TextField20, "")
-        Support.TextSetter.Invoke(TextField21, "")
-        Support.TextSetter.Invoke(TextField22, "")
-        Support.TextSetter.Invoke(TextField23, "")
-        Support.TextSetter.Invoke(TextField24, "")
-        Support.TextSetter.Invoke(TextField25, "")
-        Support.TextSetter.Invoke(TextField26, "")
+        SetControlText(TextField01, "")
+        SetControlText(TextField02, "")
+        SetControlText(TextField03, "")
+        SetControlText(NetDiscountTextBox, "")
+        SetControlText(TextField04, "")
+        SetControlText(TextField05, "")
+        SetControlText(TextField06, "")
+        SetControlText(ReferenceDocTextBox, "")
+        SetControlText(TextField07, "")
+        SetControlText(TextField08, "")
+        SetControlText(TextField09, "")
+        SetControlText(TextField10, "")
+        SetControlText(TextField11, "")
+        SetControlText(TextField12, "")
+        SetControlText(TextField13, "")
+        SetControlText(TextField14, "")
+        SetControlText(TextField15, "")
+        SetControlText(TextField16, "")
+        SetControlText(InvoiceIdTextBox, "")
+        SetControlText(TextField17, "")
+        SetControlText(TextField18, "")
+        SetControlText(TextField19, "")
+        SetControlText(TextField20, "")
+        SetControlText(TextField21, "")
+        SetControlText(TextField22, "")
+        SetControlText(TextField23, "")
+        SetControlText(TextField24, "")
+        SetControlText(TextField25, "")
+        SetControlText(TextField26, "")
         ' The terms text is the one field filled here, from string table entry 232, rather than
         ' cleared.
-        Support.TextSetter.Invoke(ConditionTextBox, Support.StringTable2.GetString(232))
+        SetControlText(ConditionTextBox, Support.StringTable2.GetString(232))
         ' The printing user comes from the paper configuration and is set straight on the control.
-        PrintByTextBox.Text = CStr(Support.Configurations.Paper.PrintBy)
+        PrintByTextBox.Text = CStr(Configurations.Paper.PrintBy)
     End Sub
 
 End Class

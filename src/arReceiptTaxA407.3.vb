@@ -17,36 +17,36 @@ Partial Public Class arReceiptTaxA407
         txtCounter.Text = CStr(_pageCounter) & StringTable2.GetString(3425)
 
         With My.Forms.frmInvoiceDetail
-            If ._chkShowDetail.Checked Then
-                txtDescription.Text = Trim(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267044)).Value) & StringTable2.GetString(69588) & Trim(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267048)).Value)
+            If .chkShowDetail.Checked Then
+                txtDescription.Text = Trim(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267044)).Value) & StringTable2.GetString(69588) & Trim(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267048)).Value)
             Else
-                txtDescription.Text = Trim(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267052)).Value)
+                txtDescription.Text = Trim(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267052)).Value)
             End If
 
             ' Notes are added only when this cell has text and the notes option is on.
-            If Trim(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267056)).Value) <> "" Then
-                If ._chkPrintDescription.Checked Then
-                    txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267072)).Value)
+            If Trim(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267056)).Value) <> "" Then
+                If .chkAddNotes.Checked Then
+                    txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267072)).Value)
                 End If
             End If
 
             ' CDbl throws on a blank or non-numeric cell.
-            txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267076)).Value), StringTable2.GetString(9062))
-            txtCode.Text = Trim(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267080)).Value)
+            txtQuantity.Text = Format(CDbl(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267076)).Value), StringTable2.GetString(9062))
+            txtCode.Text = Trim(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267080)).Value)
         End With
 
-        If My.Forms.frmInvoiceDetail._chkPrintMoney.Checked Then
+        If My.Forms.frmInvoiceDetail.chkShowPrices.Checked Then
             With My.Forms.frmInvoiceDetail
-                txtPrice.Text = Format(CDbl(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267084)).Value), StringTable2.GetString(9062))
+                txtPrice.Text = Format(CDbl(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267084)).Value), StringTable2.GetString(9062))
 
-                If My.Forms.frmInvoiceDetail._discountBahtRadio.Checked Then
-                    txtDiscount.Text = Format(CDbl(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267088)).Value), StringTable2.GetString(9062))
+                If My.Forms.frmInvoiceDetail.optDiscountAmount.Checked Then
+                    txtDiscount.Text = Format(CDbl(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267088)).Value), StringTable2.GetString(9062))
                 Else
                     ' In this branch the raw cell value is shown, unformatted, with a suffix text.
-                    txtDiscount.Text = ._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267092)).Value & StringTable2.GetString(10647)
+                    txtDiscount.Text = .dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267092)).Value & StringTable2.GetString(10647)
                 End If
 
-                txtAmount.Text = Format(CDbl(._dataGridView.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267096)).Value), StringTable2.GetString(9062))
+                txtAmount.Text = Format(CDbl(.dgvDetail.Rows(_detailIndex).Cells(ResourceReader.ReadInt32(267096)).Value), StringTable2.GetString(9062))
             End With
 
             ' This adds the formatted text, not the raw cell, so the sum matches the printed
@@ -55,9 +55,9 @@ Partial Public Class arReceiptTaxA407
         Else
             ' When prices are hidden, nothing is added to _printScale.
             With My.Forms.frmInvoiceDetail
-                txtPrice.Text = .txtEmptyValue.Text
-                txtDiscount.Text = .txtEmptyValue.Text
-                txtAmount.Text = .txtEmptyValue.Text
+                txtPrice.Text = .lblNoPrice.Text
+                txtDiscount.Text = .lblNoPrice.Text
+                txtAmount.Text = .lblNoPrice.Text
             End With
         End If
 

@@ -27,43 +27,43 @@ Partial Public Class arReceiptTaxA407
             With frmInvoiceDetail
                 ' CDbl throws on empty or non-numeric form text, so every amount field must hold a
                 ' number when amounts are shown.
-                If ._chkPrintMoney.Checked Then
-                    Me.txtTotalAmount.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
-                    Me.txtDiscount.Text = Format(CDbl(._discountTextBox.Text), StringTable2.GetString(9062))
-                    Me.lblDiscount.Text = StringTable2.GetString(295484) & ._discountPercentTextBox.Text & StringTable2.GetString(10647)
-                    Me.txtAdvance.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
-                    Me.txtDeposit.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
-                    If .cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(267112) Then
+                If .chkShowAmounts.Checked Then
+                    Me.txtTotalAmount.Text = Format(CDbl(.txtTotalAmount.Text), StringTable2.GetString(9062))
+                    Me.txtDiscount.Text = Format(CDbl(.txtDiscountAmount.Text), StringTable2.GetString(9062))
+                    Me.lblDiscount.Text = StringTable2.GetString(295484) & .txtDiscountRate.Text & StringTable2.GetString(10647)
+                    Me.txtAdvance.Text = Format(CDbl(.txtAdvance.Text), StringTable2.GetString(9062))
+                    Me.txtDeposit.Text = Format(CDbl(.txtDepositAmount.Text), StringTable2.GetString(9062))
+                    If .cboReceiptType.SelectedIndex = ResourceReader.ReadInt32(267112) Then
                         ' Reads back the discount, advance and deposit fields just formatted
                         ' above, so those assignments must run first. The deposit is subtracted
                         ' only for this receipt type.
-                        Me.txtBalance.Text = Format(CDbl(._grandTotalTextBox.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtAdvance.Text) - CDbl(Me.txtDeposit.Text), StringTable2.GetString(9062))
+                        Me.txtBalance.Text = Format(CDbl(.txtTotalAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtAdvance.Text) - CDbl(Me.txtDeposit.Text), StringTable2.GetString(9062))
                     Else
                         ' Other receipt types leave the deposit out. For example, total 1000,
                         ' discount 100 and advance 200 give a balance of 700.
-                        Me.txtBalance.Text = Format(CDbl(._grandTotalTextBox.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
+                        Me.txtBalance.Text = Format(CDbl(.txtTotalAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
                     End If
                     Me.txtAmountPaid.Text = Format(CDbl(.txtAmountPaid.Text), StringTable2.GetString(9062))
                     ' The words come from the formatted amount-paid text, so they match the
                     ' printed figure, not the raw form value.
-                    Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(Me.txtAmountPaid.Text)))
+                    Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(NumberToWords(CDbl(Me.txtAmountPaid.Text)))
                 Else
-                    Me.txtTotalAmount.Text = .txtEmptyValue.Text
-                    Me.txtDiscount.Text = .txtEmptyValue.Text
+                    Me.txtTotalAmount.Text = .txtBlankValue.Text
+                    Me.txtDiscount.Text = .txtBlankValue.Text
                     ' The discount-rate caption is still filled when the amounts are hidden.
-                    Me.lblDiscount.Text = StringTable2.GetString(295484) & ._discountPercentTextBox.Text & StringTable2.GetString(10647)
-                    Me.txtAdvance.Text = .txtEmptyValue.Text
-                    Me.txtDeposit.Text = .txtEmptyValue.Text
-                    Me.txtBalance.Text = .txtEmptyValue.Text
-                    Me.txtAmountPaid.Text = .txtEmptyValue.Text
+                    Me.lblDiscount.Text = StringTable2.GetString(295484) & .txtDiscountRate.Text & StringTable2.GetString(10647)
+                    Me.txtAdvance.Text = .txtBlankValue.Text
+                    Me.txtDeposit.Text = .txtBlankValue.Text
+                    Me.txtBalance.Text = .txtBlankValue.Text
+                    Me.txtAmountPaid.Text = .txtBlankValue.Text
                     Me.txtAmountInWords.Text = ""
                 End If
-                If ._printRemarkCheckBox.Checked Then
-                    Me.txtRemarks.Text = "" & Trim(Replace(._remarkTextBox.Text, StringTable2.GetString(232), ""))
+                If .chkShowRemarks.Checked Then
+                    Me.txtRemarks.Text = "" & Trim(Replace(.txtRemarks.Text, StringTable2.GetString(232), ""))
                 Else
                     Me.txtRemarks.Text = ""
                 End If
-                If RecordStore.Product.ShowLogo Then
+                If RecordStore.Defaults.ShowLogo Then
                     ' Checked first because Image.FromFile throws on a missing file.
                     If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
                         Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
@@ -74,22 +74,22 @@ Partial Public Class arReceiptTaxA407
                 Else
                     Me.picLogo.Visible = False
                 End If
-                If RecordStore.Product.ShowCompanyName Then
+                If RecordStore.Defaults.ShowCompanyName Then
                     ' A blank company name leaves the designer label unchanged.
-                    If Trim(RecordStore.Product.CompanyName) <> "" Then
-                        Me.lblCompanyName.Text = StringTable2.GetString(303845) & RecordStore.Product.CompanyName & StringTable2.GetString(24774)
+                    If Trim(RecordStore.Defaults.CompanyName) <> "" Then
+                        Me.lblCompanyName.Text = StringTable2.GetString(303845) & RecordStore.Defaults.CompanyName & StringTable2.GetString(24774)
                         Me.lblCompanyName.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(267140))
                     End If
                 End If
             End With
         End If
         ' This runs whether or not there is an invoice id.
-        Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex
+        Select Case frmInvoiceDetail.cboReceiptType.SelectedIndex
             Case ResourceReader.ReadInt32(267144)
-                Me.lblReceiptNo.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                Me.lblReceiptNo.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
             Case Else
-                Me.lblReceiptNo.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                Me.lblReceiptNo.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
         End Select
-        Me.txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)
+        Me.txtFooterNote.Text = "" & Trim(RecordStore.Defaults.ReceiptFooter)
     End Sub
 End Class

@@ -21,9 +21,9 @@ Partial Public Class arReceiptTaxA407
         ' values from the doc-type index. The same Case number can therefore mean a different
         ' combo entry in each block. An index outside the listed cases leaves lblDocTitle with
         ' its designer text.
-        Dim bFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkTaxReceipt), 1, 0) = ConstantTable.ReadInt32(267148)
+        Dim bFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkTaxInvoice), 1, 0) = ConstantTable.ReadInt32(267148)
         If bFlag Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(267152)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocType) - ConstantTable.ReadInt32(267152)
                 Case 0
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61895))
                 Case 1
@@ -45,43 +45,43 @@ Partial Public Class arReceiptTaxA407
         Else
             ' In this branch most cases print the user-typed txtDocTitle. Only 0, 1 and 6 use
             ' fixed table strings, the same ones the tax branch uses for those numbers.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(267156)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocType) - ConstantTable.ReadInt32(267156)
                 Case 0
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61895))
                 Case 1
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61924))
                 Case 2
                 Case 3
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
                 Case 4
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
                 Case 5
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
                 Case 6
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(325741))
                 Case 7
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
                 Case 8
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
                 Case 9
-                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
             End Select
         End If
 #End Region
 
 #Region "Note and Reference"
         ' There is no Else, so lblNote's visibility changes only when the comparison holds.
-        bFlag = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox), "", ConstantTable.ReadInt32(267160) <> 0) = ConstantTable.ReadInt32(267164)
+        bFlag = SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtNote), "", ConstantTable.ReadInt32(267160) <> 0) = ConstantTable.ReadInt32(267164)
         If bFlag Then Holder009.Invoke(lblNote, ConstantTable.ReadInt32(267168) <> 0)
         ' And does not short-circuit here, so the PO-number comparison runs even when the
         ' _defaultFlags test fails. The reference number is only tried when this test fails,
         ' and if neither holds txtReference keeps its designer text.
-        bFlag = _defaultFlags = ConstantTable.ReadInt32(267172) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber)), "", ConstantTable.ReadInt32(267176) <> 0) = ConstantTable.ReadInt32(267180), 1, 0) = ConstantTable.ReadInt32(267184)
+        bFlag = _defaultFlags = ConstantTable.ReadInt32(267172) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPoNo)), "", ConstantTable.ReadInt32(267176) <> 0) = ConstantTable.ReadInt32(267180), 1, 0) = ConstantTable.ReadInt32(267184)
         If bFlag Then
-            TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber))
+            TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPoNo))
         Else
-            bFlag = If(_defaultFlags = ConstantTable.ReadInt32(267188), 1, 0) = ConstantTable.ReadInt32(267192) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox)), "", ConstantTable.ReadInt32(267196) <> 0) = ConstantTable.ReadInt32(267200), 1, 0) = ConstantTable.ReadInt32(267204)
-            If bFlag Then TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox))
+            bFlag = If(_defaultFlags = ConstantTable.ReadInt32(267188), 1, 0) = ConstantTable.ReadInt32(267192) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRefNo)), "", ConstantTable.ReadInt32(267196) <> 0) = ConstantTable.ReadInt32(267200), 1, 0) = ConstantTable.ReadInt32(267204)
+            If bFlag Then TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRefNo))
         End If
 #End Region
 
@@ -92,7 +92,7 @@ Partial Public Class arReceiptTaxA407
         bFlag = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim bCheck As Boolean
         If bFlag Then
-            bCheck = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            bCheck = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkCompanyLogo)
             If bCheck Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ConstantTable.ReadInt32(267208) <> 0)
@@ -136,7 +136,7 @@ Partial Public Class arReceiptTaxA407
 #Region "Company"
         ' The branch name is added only when this test holds. Otherwise the company name is
         ' set without it.
-        bCheck = If(SlotHolder106.Call(RecordStore.Product.Branch, "", ConstantTable.ReadInt32(267260) <> 0) = ConstantTable.ReadInt32(267264), 1, 0) = ConstantTable.ReadInt32(267268)
+        bCheck = If(SlotHolder106.Call(RecordStore.Product.BranchName, "", ConstantTable.ReadInt32(267260) <> 0) = ConstantTable.ReadInt32(267264), 1, 0) = ConstantTable.ReadInt32(267268)
         If bCheck Then
             ' Slot indices come from the table, so the joined order follows those values
             ' rather than the order of these statements. The size read here must cover every
@@ -145,7 +145,7 @@ Partial Public Class arReceiptTaxA407
             sParts(ConstantTable.ReadInt32(267276)) = ""
             sParts(ConstantTable.ReadInt32(267280)) = SelfHolder042.Call(RecordStore.Product.CompanyName)
             sParts(ConstantTable.ReadInt32(267284)) = StringTable2.GetString(344)
-            sParts(ConstantTable.ReadInt32(267288)) = RecordStore.Product.Branch
+            sParts(ConstantTable.ReadInt32(267288)) = RecordStore.Product.BranchName
             sParts(ConstantTable.ReadInt32(267292)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Call(sParts))
         Else
@@ -156,7 +156,7 @@ Partial Public Class arReceiptTaxA407
         ' the three tests holds. The tests run in order and the first that holds picks the
         ' format. LocalFormat only switches which label strings go around Phone and Fax.
         sPhone = String.Empty
-        bCheck = If(RecordStore.Product.UseLocalLabels, 1, 0) = ConstantTable.ReadInt32(267296)
+        bCheck = If(RecordStore.Product.LocalFormat, 1, 0) = ConstantTable.ReadInt32(267296)
         If bCheck Then
             bFlag = If(SlotHolder106.Call(RecordStore.Product.Phone, "", ConstantTable.ReadInt32(267300) <> 0) = ConstantTable.ReadInt32(267304), 1, 0) = ConstantTable.ReadInt32(267308) And If(SlotHolder106.Call(RecordStore.Product.Fax, "", ConstantTable.ReadInt32(267312) <> 0) = ConstantTable.ReadInt32(267316), 1, 0) = ConstantTable.ReadInt32(267320)
             If bFlag Then
@@ -205,9 +205,9 @@ Partial Public Class arReceiptTaxA407
         ' sPhone fills the last slot of every address layout below, so the phone block must
         ' run before this one. LocalFormat picks between the two Province-dependent layouts
         ' and the single general one.
-        bCheck = If(RecordStore.Product.UseLocalLabels, 1, 0) = ConstantTable.ReadInt32(267492)
+        bCheck = If(RecordStore.Product.LocalFormat, 1, 0) = ConstantTable.ReadInt32(267492)
         If bCheck Then
-            bFlag = SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.Provincia), StringTable2.GetString(109006), ConstantTable.ReadInt32(267496) <> 0) = ConstantTable.ReadInt32(267500)
+            bFlag = SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.Province), StringTable2.GetString(109006), ConstantTable.ReadInt32(267496) <> 0) = ConstantTable.ReadInt32(267500)
             If bFlag Then
                 ' Same rule as the company-name array: the created size must cover every index
                 ' written below.
@@ -215,9 +215,9 @@ Partial Public Class arReceiptTaxA407
                 sParts(ConstantTable.ReadInt32(267508)) = ""
                 sParts(ConstantTable.ReadInt32(267512)) = RecordStore.Product.Address
                 sParts(ConstantTable.ReadInt32(267516)) = StringTable2.GetString(69591)
-                sParts(ConstantTable.ReadInt32(267520)) = SelfHolder042.Call(RecordStore.Product.Area)
+                sParts(ConstantTable.ReadInt32(267520)) = SelfHolder042.Call(RecordStore.Product.District)
                 sParts(ConstantTable.ReadInt32(267524)) = StringTable2.GetString(69588)
-                sParts(ConstantTable.ReadInt32(267528)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+                sParts(ConstantTable.ReadInt32(267528)) = SelfHolder042.Call(RecordStore.Product.Province)
                 sParts(ConstantTable.ReadInt32(267532)) = StringTable2.GetString(69588)
                 sParts(ConstantTable.ReadInt32(267536)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
                 sParts(ConstantTable.ReadInt32(267540)) = StringTable2.GetString(130359)
@@ -228,9 +228,9 @@ Partial Public Class arReceiptTaxA407
                 sParts(ConstantTable.ReadInt32(267552)) = ""
                 sParts(ConstantTable.ReadInt32(267556)) = SelfHolder042.Call(RecordStore.Product.Address)
                 sParts(ConstantTable.ReadInt32(267560)) = StringTable2.GetString(69574)
-                sParts(ConstantTable.ReadInt32(267564)) = SelfHolder042.Call(RecordStore.Product.Area)
+                sParts(ConstantTable.ReadInt32(267564)) = SelfHolder042.Call(RecordStore.Product.District)
                 sParts(ConstantTable.ReadInt32(267568)) = StringTable2.GetString(69581)
-                sParts(ConstantTable.ReadInt32(267572)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+                sParts(ConstantTable.ReadInt32(267572)) = SelfHolder042.Call(RecordStore.Product.Province)
                 sParts(ConstantTable.ReadInt32(267576)) = StringTable2.GetString(69588)
                 sParts(ConstantTable.ReadInt32(267580)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
                 sParts(ConstantTable.ReadInt32(267584)) = StringTable2.GetString(130359)
@@ -242,9 +242,9 @@ Partial Public Class arReceiptTaxA407
             sParts(ConstantTable.ReadInt32(267596)) = ""
             sParts(ConstantTable.ReadInt32(267600)) = RecordStore.Product.Address
             sParts(ConstantTable.ReadInt32(267604)) = StringTable2.GetString(69588)
-            sParts(ConstantTable.ReadInt32(267608)) = SelfHolder042.Call(RecordStore.Product.Area)
+            sParts(ConstantTable.ReadInt32(267608)) = SelfHolder042.Call(RecordStore.Product.District)
             sParts(ConstantTable.ReadInt32(267612)) = StringTable2.GetString(69588)
-            sParts(ConstantTable.ReadInt32(267616)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+            sParts(ConstantTable.ReadInt32(267616)) = SelfHolder042.Call(RecordStore.Product.Province)
             sParts(ConstantTable.ReadInt32(267620)) = StringTable2.GetString(69588)
             sParts(ConstantTable.ReadInt32(267624)) = SelfHolder042.Call(RecordStore.Product.PostalCode)
             sParts(ConstantTable.ReadInt32(267628)) = StringTable2.GetString(130359)
@@ -257,18 +257,18 @@ Partial Public Class arReceiptTaxA407
         ' Visual Basic, so both the Email and the Website comparisons always run.
         bCheck = If(SlotHolder106.Call(RecordStore.Product.Email, "", ConstantTable.ReadInt32(267636) <> 0) = ConstantTable.ReadInt32(267640), 1, 0) = ConstantTable.ReadInt32(267644) Or If(SlotHolder106.Call(RecordStore.Product.Website, "", ConstantTable.ReadInt32(267648) <> 0) = ConstantTable.ReadInt32(267652), 1, 0) = ConstantTable.ReadInt32(267656)
         If bCheck Then ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Call(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), sContact))
-        ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Call("", RecordStore.Product.TaxNumber))
+        ProtectedSelfHolder040.Invoke(txtTaxId, DayHolder.Call("", RecordStore.Product.TaxId))
 #End Region
 
 #Region "Customer"
         ' frm is the same form reached through ReportContext above. Caching it keeps the
         ' customer reads short.
         frm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frm._customerNameTextBox)))
+        ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frm.txtCustomerName)))
         ' The copy name is always filled in. Whether it shows is decided by chkShowCopyName
         ' below.
-        ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(frm._customerNameTextBox)))
-        ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Call(Holder045.Invoke(frm._remarkTextBox)))
+        ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(frm.txtCustomerName)))
+        ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Call(Holder045.Invoke(frm.txtNote)))
         ' The Else clears the branch box explicitly, so a failed check prints an empty box
         ' instead of the designer text.
         bCheck = SlotHolder078.Call(PloverHolder.Invoke(frm.txtCustomerBranch), ConstantTable.ReadInt32(267660), ConstantTable.ReadInt32(267664) <> 0)
@@ -277,31 +277,31 @@ Partial Public Class arReceiptTaxA407
         Else
             ProtectedSelfHolder040.Invoke(txtCustomerBranch, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtAddress1, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frm._addressTextBox))))
-        ProtectedSelfHolder040.Invoke(txtAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frm._customerAmphurTextBox))))
-        ProtectedSelfHolder040.Invoke(txtAddress3, DayHolder.Call("", Holder045.Invoke(frm._customerProvinceTextBox)))
+        ProtectedSelfHolder040.Invoke(txtAddress1, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frm.txtAddress1))))
+        ProtectedSelfHolder040.Invoke(txtAddress2, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frm.txtAddress2))))
+        ProtectedSelfHolder040.Invoke(txtAddress3, DayHolder.Call("", Holder045.Invoke(frm.txtAddressLine3)))
         ' No Else here: txtAddress4 keeps its designer text when the txtAddress1 check fails.
         ' The text comes from frm.txtAddress, not from a numbered address box.
-        bCheck = SlotHolder078.Call(PloverHolder.Invoke(frm._addressTextBox), ConstantTable.ReadInt32(267668), ConstantTable.ReadInt32(267672) <> 0)
-        If bCheck Then ProtectedSelfHolder040.Invoke(txtAddress4, Holder045.Invoke(frm._addressTextBox))
-        ProtectedSelfHolder040.Invoke(txtCustomerTaxId, DayHolder.Call("", Holder045.Invoke(frm._customerTaxIdTextBox)))
-        ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(frm._telephoneTextBox)))
+        bCheck = SlotHolder078.Call(PloverHolder.Invoke(frm.txtAddress1), ConstantTable.ReadInt32(267668), ConstantTable.ReadInt32(267672) <> 0)
+        If bCheck Then ProtectedSelfHolder040.Invoke(txtAddress4, Holder045.Invoke(frm.txtAddress))
+        ProtectedSelfHolder040.Invoke(txtCustomerTaxId, DayHolder.Call("", Holder045.Invoke(frm.txtTaxNo)))
+        ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(frm.txtPhone)))
         ' CType to DateFormat does not validate the table value, so an integer outside the
         ' enum is passed on to the formatting call as it is.
-        ProtectedSelfHolder040.Invoke(txtDocDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frm._dateInvoicePicker)))), CType(ConstantTable.ReadInt32(267676), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frm._dateDuePicker), CType(ConstantTable.ReadInt32(267680), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtRemark, DayHolder.Call("", Holder045.Invoke(frm._remarkTextBox)))
+        ProtectedSelfHolder040.Invoke(txtDocDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frm.dtpDocDate)))), CType(ConstantTable.ReadInt32(267676), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frm.dtpDueDate), CType(ConstantTable.ReadInt32(267680), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtRemark, DayHolder.Call("", Holder045.Invoke(frm.txtRemark)))
 
         ' Both branches set visibility from table values, so every print sets this box
         ' explicitly.
-        bCheck = BoolConverter.Invoke(frm.chkShowNameCopy)
+        bCheck = BoolConverter.Invoke(frm.chkShowCopyName)
         If bCheck Then
             Holder009.Invoke(txtCustomerNameCopy, ConstantTable.ReadInt32(267684) <> 0)
         Else
             Holder009.Invoke(txtCustomerNameCopy, ConstantTable.ReadInt32(267688) <> 0)
         End If
 
-        bCheck = BoolConverter.Invoke(frm._dateInvoiceCheckBox)
+        bCheck = BoolConverter.Invoke(frm.chkShowDocDate)
         If bCheck Then
             Holder009.Invoke(txtDocDate, ConstantTable.ReadInt32(267692) <> 0)
             Holder009.Invoke(lblDocDate, ConstantTable.ReadInt32(267696) <> 0)
@@ -310,7 +310,7 @@ Partial Public Class arReceiptTaxA407
             Holder009.Invoke(lblDocDate, ConstantTable.ReadInt32(267704) <> 0)
         End If
 
-        bCheck = BoolConverter.Invoke(frm._dateDueCheckBox)
+        bCheck = BoolConverter.Invoke(frm.chkShowDueDate)
         If bCheck Then
             Holder009.Invoke(txtDueDate, ConstantTable.ReadInt32(267708) <> 0)
             Holder009.Invoke(lblDueDate, ConstantTable.ReadInt32(267712) <> 0)

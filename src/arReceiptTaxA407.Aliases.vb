@@ -1,0 +1,15 @@
+Partial Public Class arReceiptTaxA407
+    ''' <summary>
+    ''' Sets a field's text (TextSetter).
+    ''' </summary>
+    Private Shared Sub SetControlText(ByVal control As Object, ByVal text As String)
+        Support.TextSetter.Invoke(control, text)
+    End Sub
+
+    ''' <summary>
+    ''' The amount written out in words (StaffRoster.AmountToWords).
+    ''' </summary>
+    Private Shared Function NumberToWords(ByVal value As Double) As String
+        Return Support.StaffRoster.AmountToWords(value)
+    End Function
+End Class
