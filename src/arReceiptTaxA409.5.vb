@@ -15,13 +15,13 @@ Partial Public Class arReceiptTaxA409
         Dim invoiceForm As frmInvoiceDetail
         ' The checkbox is turned into 1 or 0 and compared with a stored number. The result
         ' picks which of the two title tables below applies.
-        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(273816))
+        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkAlternateTitle), 1, 0) = ResourceReader.ReadInt32(273816))
         If condition Then
             ' VB Select Case never falls through. A Case with no body (Case 3 here) leaves
             ' lblTitle unchanged, and so does any value with no Case at all. The offset comes
             ' from a different stored number than the one at 38, so the same Case number may
             ' stand for a different document type in each branch.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(273820)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273820)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
@@ -44,43 +44,43 @@ Partial Public Class arReceiptTaxA409
             ' In this branch most types print the text typed in txtDocumentType rather than a
             ' fixed string. Only 0, 1 and 6 use fixed strings. Case 2 has no body, so it
             ' leaves lblTitle unchanged.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(273824)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273824)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61924))
                 Case 2
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
                 Case 5
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
                 Case 6
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
                 Case 9
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
             End Select
         End If
 
         ' The series code is tested against stored values. lblNote is only touched when the
         ' test passes; otherwise it keeps its previous state.
-        condition = (SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSeriesCode), "", ResourceReader.ReadInt32(273828) <> 0) = ResourceReader.ReadInt32(273832))
+        condition = (SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtSeriesCode), "", ResourceReader.ReadInt32(273828) <> 0) = ResourceReader.ReadInt32(273832))
         If condition Then Holder009.Invoke(lblNote, ResourceReader.ReadInt32(273836) <> 0)
 
         ' VB And does not short-circuit, so the header text test runs even when
         ' _maxRowsPerPage does not match. txtHeaderB is only tried when this whole condition
         ' fails. If neither passes, lblSubtitle keeps its earlier text.
-        condition = (_maxRowsPerPage = ResourceReader.ReadInt32(273840)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(273844) <> 0) = ResourceReader.ReadInt32(273848), 1, 0) = ResourceReader.ReadInt32(273852))
+        condition = (_maxRowsPerPage = ResourceReader.ReadInt32(273840)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderA)), "", ResourceReader.ReadInt32(273844) <> 0) = ResourceReader.ReadInt32(273848), 1, 0) = ResourceReader.ReadInt32(273852))
         If condition Then
-            TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
+            TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderA))
         Else
-            condition = (If(_maxRowsPerPage = ResourceReader.ReadInt32(273856), 1, 0) = ResourceReader.ReadInt32(273860)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(273864) <> 0) = ResourceReader.ReadInt32(273868), 1, 0) = ResourceReader.ReadInt32(273872))
-            If condition Then TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
+            condition = (If(_maxRowsPerPage = ResourceReader.ReadInt32(273856), 1, 0) = ResourceReader.ReadInt32(273860)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderB)), "", ResourceReader.ReadInt32(273864) <> 0) = ResourceReader.ReadInt32(273868), 1, 0) = ResourceReader.ReadInt32(273872))
+            If condition Then TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderB))
         End If
 
         ' The logo path is built from DatabaseModule.MessageText and LogoFile. The same path
@@ -90,7 +90,7 @@ Partial Public Class arReceiptTaxA409
         If condition Then
             ' chkShowLogo only matters when the LogoFile path passes the test at 72. Otherwise
             ' the fallback image at 295691 is tried.
-            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
             If flag Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(273876) <> 0)
@@ -134,18 +134,18 @@ Partial Public Class arReceiptTaxA409
         ' The parts array is sized by a stored number and filled at stored indexes. Any index
         ' outside that size throws IndexOutOfRangeException, so the size and all indexes must
         ' change together.
-        flag = (If(SlotHolder106.Execute(RecordStore.Product.TradeName, "", ResourceReader.ReadInt32(273928) <> 0) = ResourceReader.ReadInt32(273932), 1, 0) = ResourceReader.ReadInt32(273936))
+        flag = (If(SlotHolder106.Execute(RecordStore.Defaults.TradeName, "", ResourceReader.ReadInt32(273928) <> 0) = ResourceReader.ReadInt32(273932), 1, 0) = ResourceReader.ReadInt32(273936))
         If flag Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(273940))
             parts(ResourceReader.ReadInt32(273944)) = ""
-            parts(ResourceReader.ReadInt32(273948)) = SelfHolder042.Execute(RecordStore.Product.CompanyName)
+            parts(ResourceReader.ReadInt32(273948)) = SelfHolder042.Execute(RecordStore.Defaults.CompanyName)
             parts(ResourceReader.ReadInt32(273952)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(273956)) = RecordStore.Product.TradeName
+            parts(ResourceReader.ReadInt32(273956)) = RecordStore.Defaults.TradeName
             parts(ResourceReader.ReadInt32(273960)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Execute(parts))
         Else
             ' Without a trade name, only the company name is used.
-            ProtectedSelfHolder040.Invoke(txtCompanyName, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Product.CompanyName)))
+            ProtectedSelfHolder040.Invoke(txtCompanyName, DayHolder.Execute("", SelfHolder042.Execute(RecordStore.Defaults.CompanyName)))
         End If
 
         ' phoneLine stays empty when none of the three Phone1/Phone2 combinations below
@@ -153,31 +153,31 @@ Partial Public Class arReceiptTaxA409
         phoneLine = String.Empty
         ' ShowPhoneLabels only switches which label strings go around the numbers. The same
         ' three Phone1/Phone2 combinations are tested in both branches.
-        flag = (If(RecordStore.Product.ShowPhoneLabels, 1, 0) = ResourceReader.ReadInt32(273964))
+        flag = (If(RecordStore.Defaults.ShowPhoneLabels, 1, 0) = ResourceReader.ReadInt32(273964))
         If flag Then
-            condition = (If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(273968) <> 0) = ResourceReader.ReadInt32(273972), 1, 0) = ResourceReader.ReadInt32(273976)) And (If(SlotHolder106.Execute(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(273980) <> 0) = ResourceReader.ReadInt32(273984), 1, 0) = ResourceReader.ReadInt32(273988))
+            condition = (If(SlotHolder106.Execute(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(273968) <> 0) = ResourceReader.ReadInt32(273972), 1, 0) = ResourceReader.ReadInt32(273976)) And (If(SlotHolder106.Execute(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(273980) <> 0) = ResourceReader.ReadInt32(273984), 1, 0) = ResourceReader.ReadInt32(273988))
             If condition Then
-                phoneLine = SharedHolder138.Execute(StringTable2.GetString(295710), RecordStore.Product.Phone, StringTable2.GetString(295725), RecordStore.Product.Phone2)
+                phoneLine = SharedHolder138.Execute(StringTable2.GetString(295710), RecordStore.Defaults.Phone1, StringTable2.GetString(295725), RecordStore.Defaults.Phone2)
             Else
-                flag = (If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(273992) <> 0) = ResourceReader.ReadInt32(273996), 1, 0) = ResourceReader.ReadInt32(274000)) And (SlotHolder106.Execute(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(274004) <> 0) = ResourceReader.ReadInt32(274008))
+                flag = (If(SlotHolder106.Execute(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(273992) <> 0) = ResourceReader.ReadInt32(273996), 1, 0) = ResourceReader.ReadInt32(274000)) And (SlotHolder106.Execute(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(274004) <> 0) = ResourceReader.ReadInt32(274008))
                 If flag Then
-                    phoneLine = DayHolder.Execute(StringTable2.GetString(295710), RecordStore.Product.Phone)
+                    phoneLine = DayHolder.Execute(StringTable2.GetString(295710), RecordStore.Defaults.Phone1)
                 Else
-                    flag = (SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(274012) <> 0) = ResourceReader.ReadInt32(274016)) And (If(SlotHolder106.Execute(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(274020) <> 0) = ResourceReader.ReadInt32(274024), 1, 0) = ResourceReader.ReadInt32(274028))
-                    If flag Then phoneLine = DayHolder.Execute(StringTable2.GetString(295746), RecordStore.Product.Phone2)
+                    flag = (SlotHolder106.Execute(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(274012) <> 0) = ResourceReader.ReadInt32(274016)) And (If(SlotHolder106.Execute(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(274020) <> 0) = ResourceReader.ReadInt32(274024), 1, 0) = ResourceReader.ReadInt32(274028))
+                    If flag Then phoneLine = DayHolder.Execute(StringTable2.GetString(295746), RecordStore.Defaults.Phone2)
                 End If
             End If
         Else
-            flag = (If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(274032) <> 0) = ResourceReader.ReadInt32(274036), 1, 0) = ResourceReader.ReadInt32(274040)) And (If(SlotHolder106.Execute(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(274044) <> 0) = ResourceReader.ReadInt32(274048), 1, 0) = ResourceReader.ReadInt32(274052))
+            flag = (If(SlotHolder106.Execute(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(274032) <> 0) = ResourceReader.ReadInt32(274036), 1, 0) = ResourceReader.ReadInt32(274040)) And (If(SlotHolder106.Execute(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(274044) <> 0) = ResourceReader.ReadInt32(274048), 1, 0) = ResourceReader.ReadInt32(274052))
             If flag Then
-                phoneLine = SharedHolder138.Execute(StringTable2.GetString(295765), RecordStore.Product.Phone, StringTable2.GetString(295780), RecordStore.Product.Phone2)
+                phoneLine = SharedHolder138.Execute(StringTable2.GetString(295765), RecordStore.Defaults.Phone1, StringTable2.GetString(295780), RecordStore.Defaults.Phone2)
             Else
-                flag = (If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(274056) <> 0) = ResourceReader.ReadInt32(274060), 1, 0) = ResourceReader.ReadInt32(274064)) And (SlotHolder106.Execute(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(274068) <> 0) = ResourceReader.ReadInt32(274072))
+                flag = (If(SlotHolder106.Execute(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(274056) <> 0) = ResourceReader.ReadInt32(274060), 1, 0) = ResourceReader.ReadInt32(274064)) And (SlotHolder106.Execute(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(274068) <> 0) = ResourceReader.ReadInt32(274072))
                 If flag Then
-                    phoneLine = DayHolder.Execute(StringTable2.GetString(295765), RecordStore.Product.Phone)
+                    phoneLine = DayHolder.Execute(StringTable2.GetString(295765), RecordStore.Defaults.Phone1)
                 Else
-                    flag = (SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(274076) <> 0) = ResourceReader.ReadInt32(274080)) And (If(SlotHolder106.Execute(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(274084) <> 0) = ResourceReader.ReadInt32(274088), 1, 0) = ResourceReader.ReadInt32(274092))
-                    If flag Then phoneLine = DayHolder.Execute(StringTable2.GetString(295797), RecordStore.Product.Phone2)
+                    flag = (SlotHolder106.Execute(RecordStore.Defaults.Phone1, "", ResourceReader.ReadInt32(274076) <> 0) = ResourceReader.ReadInt32(274080)) And (If(SlotHolder106.Execute(RecordStore.Defaults.Phone2, "", ResourceReader.ReadInt32(274084) <> 0) = ResourceReader.ReadInt32(274088), 1, 0) = ResourceReader.ReadInt32(274092))
+                    If flag Then phoneLine = DayHolder.Execute(StringTable2.GetString(295797), RecordStore.Defaults.Phone2)
                 End If
             End If
         End If
@@ -185,51 +185,51 @@ Partial Public Class arReceiptTaxA409
         ' The same three-way pattern as phoneLine, applied to fax and email. faxLine stays
         ' empty when no combination matches.
         faxLine = String.Empty
-        flag = (If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(274096) <> 0) = ResourceReader.ReadInt32(274100), 1, 0) = ResourceReader.ReadInt32(274104)) And (If(SlotHolder106.Execute(RecordStore.Product.Email, "", ResourceReader.ReadInt32(274108) <> 0) = ResourceReader.ReadInt32(274112), 1, 0) = ResourceReader.ReadInt32(274116))
+        flag = (If(SlotHolder106.Execute(RecordStore.Defaults.FaxNumber, "", ResourceReader.ReadInt32(274096) <> 0) = ResourceReader.ReadInt32(274100), 1, 0) = ResourceReader.ReadInt32(274104)) And (If(SlotHolder106.Execute(RecordStore.Defaults.EmailAddress, "", ResourceReader.ReadInt32(274108) <> 0) = ResourceReader.ReadInt32(274112), 1, 0) = ResourceReader.ReadInt32(274116))
         If flag Then
-            faxLine = SharedHolder138.Execute("", RecordStore.Product.Fax, StringTable2.GetString(130359), RecordStore.Product.Email)
+            faxLine = SharedHolder138.Execute("", RecordStore.Defaults.FaxNumber, StringTable2.GetString(130359), RecordStore.Defaults.EmailAddress)
         Else
-            flag = (If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(274120) <> 0) = ResourceReader.ReadInt32(274124), 1, 0) = ResourceReader.ReadInt32(274128)) And (SlotHolder106.Execute(RecordStore.Product.Email, "", ResourceReader.ReadInt32(274132) <> 0) = ResourceReader.ReadInt32(274136))
+            flag = (If(SlotHolder106.Execute(RecordStore.Defaults.FaxNumber, "", ResourceReader.ReadInt32(274120) <> 0) = ResourceReader.ReadInt32(274124), 1, 0) = ResourceReader.ReadInt32(274128)) And (SlotHolder106.Execute(RecordStore.Defaults.EmailAddress, "", ResourceReader.ReadInt32(274132) <> 0) = ResourceReader.ReadInt32(274136))
             If flag Then
-                faxLine = DayHolder.Execute("", RecordStore.Product.Fax)
+                faxLine = DayHolder.Execute("", RecordStore.Defaults.FaxNumber)
             Else
-                flag = (SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(274140) <> 0) = ResourceReader.ReadInt32(274144)) And (If(SlotHolder106.Execute(RecordStore.Product.Email, "", ResourceReader.ReadInt32(274148) <> 0) = ResourceReader.ReadInt32(274152), 1, 0) = ResourceReader.ReadInt32(274156))
-                If flag Then faxLine = DayHolder.Execute("", RecordStore.Product.Email)
+                flag = (SlotHolder106.Execute(RecordStore.Defaults.FaxNumber, "", ResourceReader.ReadInt32(274140) <> 0) = ResourceReader.ReadInt32(274144)) And (If(SlotHolder106.Execute(RecordStore.Defaults.EmailAddress, "", ResourceReader.ReadInt32(274148) <> 0) = ResourceReader.ReadInt32(274152), 1, 0) = ResourceReader.ReadInt32(274156))
+                If flag Then faxLine = DayHolder.Execute("", RecordStore.Defaults.EmailAddress)
             End If
         End If
 
         ' ShowPhoneLabels is read a second time here. It chooses the separators used between
         ' the address fields.
-        flag = (If(RecordStore.Product.ShowPhoneLabels, 1, 0) = ResourceReader.ReadInt32(274160))
+        flag = (If(RecordStore.Defaults.ShowPhoneLabels, 1, 0) = ResourceReader.ReadInt32(274160))
         If flag Then
             ' The city is compared with a fixed string. The result only changes the
             ' separators, not which fields are included.
-            condition = (SlotHolder106.Execute(SelfHolder042.Execute(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(274164) <> 0) = ResourceReader.ReadInt32(274168))
+            condition = (SlotHolder106.Execute(SelfHolder042.Execute(RecordStore.Defaults.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(274164) <> 0) = ResourceReader.ReadInt32(274168))
             If condition Then
                 ' Each of the three layouts places phoneLine last. It must already be built at
                 ' this point, which is why the phone block comes first.
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(274172))
                 parts(ResourceReader.ReadInt32(274176)) = ""
-                parts(ResourceReader.ReadInt32(274180)) = RecordStore.Product.Activity
+                parts(ResourceReader.ReadInt32(274180)) = RecordStore.Defaults.Activity
                 parts(ResourceReader.ReadInt32(274184)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(274188)) = SelfHolder042.Execute(RecordStore.Product.Address)
+                parts(ResourceReader.ReadInt32(274188)) = SelfHolder042.Execute(RecordStore.Defaults.Address)
                 parts(ResourceReader.ReadInt32(274192)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(274196)) = SelfHolder042.Execute(RecordStore.Product.City)
+                parts(ResourceReader.ReadInt32(274196)) = SelfHolder042.Execute(RecordStore.Defaults.City)
                 parts(ResourceReader.ReadInt32(274200)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(274204)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(274204)) = SelfHolder042.Execute(RecordStore.Defaults.PostalCode)
                 parts(ResourceReader.ReadInt32(274208)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(274212)) = phoneLine
                 ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Execute(parts))
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(274216))
                 parts(ResourceReader.ReadInt32(274220)) = ""
-                parts(ResourceReader.ReadInt32(274224)) = SelfHolder042.Execute(RecordStore.Product.Activity)
+                parts(ResourceReader.ReadInt32(274224)) = SelfHolder042.Execute(RecordStore.Defaults.Activity)
                 parts(ResourceReader.ReadInt32(274228)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(274232)) = SelfHolder042.Execute(RecordStore.Product.Address)
+                parts(ResourceReader.ReadInt32(274232)) = SelfHolder042.Execute(RecordStore.Defaults.Address)
                 parts(ResourceReader.ReadInt32(274236)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(274240)) = SelfHolder042.Execute(RecordStore.Product.City)
+                parts(ResourceReader.ReadInt32(274240)) = SelfHolder042.Execute(RecordStore.Defaults.City)
                 parts(ResourceReader.ReadInt32(274244)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(274248)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(274248)) = SelfHolder042.Execute(RecordStore.Defaults.PostalCode)
                 parts(ResourceReader.ReadInt32(274252)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(274256)) = phoneLine
                 ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Execute(parts))
@@ -237,13 +237,13 @@ Partial Public Class arReceiptTaxA409
         Else
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(274260))
             parts(ResourceReader.ReadInt32(274264)) = ""
-            parts(ResourceReader.ReadInt32(274268)) = RecordStore.Product.Activity
+            parts(ResourceReader.ReadInt32(274268)) = RecordStore.Defaults.Activity
             parts(ResourceReader.ReadInt32(274272)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(274276)) = SelfHolder042.Execute(RecordStore.Product.Address)
+            parts(ResourceReader.ReadInt32(274276)) = SelfHolder042.Execute(RecordStore.Defaults.Address)
             parts(ResourceReader.ReadInt32(274280)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(274284)) = SelfHolder042.Execute(RecordStore.Product.City)
+            parts(ResourceReader.ReadInt32(274284)) = SelfHolder042.Execute(RecordStore.Defaults.City)
             parts(ResourceReader.ReadInt32(274288)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(274292)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
+            parts(ResourceReader.ReadInt32(274292)) = SelfHolder042.Execute(RecordStore.Defaults.PostalCode)
             parts(ResourceReader.ReadInt32(274296)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(274300)) = phoneLine
             ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Execute(parts))
@@ -251,49 +251,49 @@ Partial Public Class arReceiptTaxA409
 
         ' This uses Or, unlike the And tests at 156. faxLine is added if either the fax or the
         ' email test passes, even though faxLine itself may be empty.
-        flag = (If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(274304) <> 0) = ResourceReader.ReadInt32(274308), 1, 0) = ResourceReader.ReadInt32(274312)) Or (If(SlotHolder106.Execute(RecordStore.Product.Email, "", ResourceReader.ReadInt32(274316) <> 0) = ResourceReader.ReadInt32(274320), 1, 0) = ResourceReader.ReadInt32(274324))
+        flag = (If(SlotHolder106.Execute(RecordStore.Defaults.FaxNumber, "", ResourceReader.ReadInt32(274304) <> 0) = ResourceReader.ReadInt32(274308), 1, 0) = ResourceReader.ReadInt32(274312)) Or (If(SlotHolder106.Execute(RecordStore.Defaults.EmailAddress, "", ResourceReader.ReadInt32(274316) <> 0) = ResourceReader.ReadInt32(274320), 1, 0) = ResourceReader.ReadInt32(274324))
         ' The text is appended to the current contents of txtDetails. It must run after
         ' txtDetails is assigned above, or the address lines would be lost.
         If flag Then ProtectedSelfHolder040.Invoke(txtDetails, InstanceHolder095.Execute(TextConverter.Invoke(txtDetails), StringTable2.GetString(130359), faxLine))
         ' Tax details are always overwritten here, including the values set at 93 and 109.
-        ProtectedSelfHolder040.Invoke(txtTaxDetails, DayHolder.Execute("", RecordStore.Product.TaxDetails))
+        ProtectedSelfHolder040.Invoke(txtTaxDetails, DayHolder.Execute("", RecordStore.Defaults.TaxDetails))
 
         ' Later fields are read through this local reference to the same form.
-        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
+        invoiceForm = ReportContext.ActiveDocument.frmInvoiceDetail
+        ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtNumber)))
         ' The barcode and txtNumber take the same source text, so the printed number and the
         ' barcode match.
-        ClosingHolder.Invoke(bcNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
+        ClosingHolder.Invoke(bcNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtNumber)))
         ProtectedSelfHolder040.Invoke(txtSeries, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtSeriesCode)))
         ' The customer text is printed only when the cboCustomer test passes. Otherwise an
         ' empty string is written, so no earlier value remains.
-        flag = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.CustomerComboBox), ResourceReader.ReadInt32(274328), ResourceReader.ReadInt32(274332) <> 0)
+        flag = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.cboCustomer), ResourceReader.ReadInt32(274328), ResourceReader.ReadInt32(274332) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Invoke(txtCustomer, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.CustomerComboBox)))
+            ProtectedSelfHolder040.Invoke(txtCustomer, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.cboCustomer)))
         Else
             ProtectedSelfHolder040.Invoke(txtCustomer, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtPaymentMethod, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm._payMethodComboBox))))
+        ProtectedSelfHolder040.Invoke(txtPaymentMethod, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtPaymentMethod))))
         ProtectedSelfHolder040.Invoke(txtPurpose, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtPurpose))))
-        ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", Holder045.Invoke(invoiceForm._remarkTextBox)))
-        flag = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm._payMethodComboBox), ResourceReader.ReadInt32(274336), ResourceReader.ReadInt32(274340) <> 0)
+        ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtNotes)))
+        flag = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.txtPaymentMethod), ResourceReader.ReadInt32(274336), ResourceReader.ReadInt32(274340) <> 0)
         ' txtPaymentDetails is assigned only when the payment test passes. Otherwise it keeps
         ' whatever value it already had.
-        If flag Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(invoiceForm.txtPaymentDetails))
+        If flag Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(invoiceForm.txtDetails))
         ProtectedSelfHolder040.Invoke(txtLoading, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtLoadingPlace)))
         ProtectedSelfHolder040.Invoke(txtDelivery, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtDestination)))
         ' The issue time goes through several conversions before formatting. The DateFormat
         ' value is a stored number cast to the VB DateFormat enumeration, so it must be a
         ' member of that enumeration.
-        ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(invoiceForm.dtpTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(invoiceForm.dtpIssueTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
         ' The delivery date is formatted directly, without the extra conversions used for the
         ' issue time.
-        ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpShipDate), CType(ResourceReader.ReadInt32(274348), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(274348), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtVehicle, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtVehicle)))
 
         ' The barcode always receives the number at 220. This flag only picks which stored
         ' value is passed to Holder009 for it.
-        flag = BoolConverter.Invoke(invoiceForm._printBarcodeCheckBox)
+        flag = BoolConverter.Invoke(invoiceForm.chkShowBarcode)
         If flag Then
             Holder009.Invoke(bcNumber, ResourceReader.ReadInt32(274352) <> 0)
         Else
@@ -302,7 +302,7 @@ Partial Public Class arReceiptTaxA409
 
         ' The value and its label are always set as a pair, so they cannot get out of step
         ' with each other.
-        flag = BoolConverter.Invoke(invoiceForm.chkShowTime)
+        flag = BoolConverter.Invoke(invoiceForm.chkShowIssueTime)
         If flag Then
             Holder009.Invoke(txtIssueTime, ResourceReader.ReadInt32(274360) <> 0)
             Holder009.Invoke(lblIssueTime, ResourceReader.ReadInt32(274364) <> 0)
