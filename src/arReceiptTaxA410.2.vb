@@ -15,7 +15,7 @@ Partial Public Class arReceiptTaxA410
             .Orientation = CType(ResourceReader.ReadInt32(277192), PageOrientation)
             ' Only the custom size reads a height and width. An index outside 0 to 2 leaves
             ' the paper kind unchanged.
-            Select Case frmInvoiceDetail._paperSizeComboBox.SelectedIndex
+            Select Case frmInvoiceDetail.cboPaperSize.SelectedIndex
                 Case 0
                     .PaperKind = PaperKind.Letter
                 Case 1
@@ -57,7 +57,7 @@ Partial Public Class arReceiptTaxA410
         Me.txtDetailNote.Text = ""
         Me.txtUnit.Text = ""
         Me.txtCaption.Text = StringTable2.GetString(232)
-        Me.lblHeader.Text = frmInvoiceDetail._headerInvoiceTextBox.Text.Trim
+        Me.lblHeader.Text = frmInvoiceDetail.txtReceiptTitle.Text.Trim
     End Sub
 
     ''' <summary>
@@ -67,33 +67,33 @@ Partial Public Class arReceiptTaxA410
     Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         Me.txtLineNo.Text = _lineCount & StringTable2.GetString(3425)
         With frmInvoiceDetail
-            If ._showIdCheckBox.Checked Then
-                Me.txtDescription.Text = UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277216)).Value.ToString)) & StringTable2.GetString(69588) & UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277220)).Value.ToString))
+            If .chkShowItemCode.Checked Then
+                Me.txtDescription.Text = UCase(Trim(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277216)).Value.ToString)) & StringTable2.GetString(69588) & UCase(Trim(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277220)).Value.ToString))
             Else
-                Me.txtDescription.Text = UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277224)).Value.ToString))
+                Me.txtDescription.Text = UCase(Trim(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277224)).Value.ToString))
             End If
             ' The serial is appended only when this cell is non-blank and chkShowSerial is
             ' checked. The test and the appended text come from separate stored column
             ' indices.
-            If UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277228)).Value.ToString)) <> "" Then
+            If UCase(Trim(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277228)).Value.ToString)) <> "" Then
                 If .chkShowSerial.Checked Then
-                    Me.txtDescription.Text = Me.txtDescription.Text & StringTable2.GetString(130359) & UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277244)).Value.ToString))
+                    Me.txtDescription.Text = Me.txtDescription.Text & StringTable2.GetString(130359) & UCase(Trim(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277244)).Value.ToString))
                 End If
             End If
-            Me.txtRate.Text = Format(Val(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277248)).Value.ToString), StringTable2.GetString(9062))
-            Me.txtUnit.Text = UCase(Trim(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277252)).Value.ToString))
+            Me.txtRate.Text = Format(Val(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277248)).Value.ToString), StringTable2.GetString(9062))
+            Me.txtUnit.Text = UCase(Trim(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277252)).Value.ToString))
         End With
-        If frmInvoiceDetail._chkPrintMoney.Checked Then
+        If frmInvoiceDetail.chkShowPrices.Checked Then
             With frmInvoiceDetail
-                Me.txtQuantity.Text = Format(Val(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277256)).Value.ToString), StringTable2.GetString(9062))
-                If ._vatIncludeCheckBox.Checked Then
-                    Me.txtPrice.Text = Format(Val(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277260)).Value.ToString), StringTable2.GetString(9062))
+                Me.txtQuantity.Text = Format(Val(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277256)).Value.ToString), StringTable2.GetString(9062))
+                If .optTaxInclusive.Checked Then
+                    Me.txtPrice.Text = Format(Val(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277260)).Value.ToString), StringTable2.GetString(9062))
                 Else
                     ' Unlike the other figures, this price is formatted from the raw cell text
                     ' without Val and with its own format string.
-                    Me.txtPrice.Text = Trim(Format(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277264)).Value.ToString, StringTable2.GetString(10647)))
+                    Me.txtPrice.Text = Trim(Format(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277264)).Value.ToString, StringTable2.GetString(10647)))
                 End If
-                Me.txtAmount.Text = Format(Val(._dataGridView.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277268)).Value.ToString), StringTable2.GetString(9062))
+                Me.txtAmount.Text = Format(Val(.dgvItems.Rows(_columnIndex).Cells(ResourceReader.ReadInt32(277268)).Value.ToString), StringTable2.GetString(9062))
             End With
             ' The total adds the amount parsed back from its formatted text, so it carries the
             ' rounding shown on the receipt; lines printed without prices add nothing.
@@ -102,9 +102,9 @@ Partial Public Class arReceiptTaxA410
             With frmInvoiceDetail
                 ' Without prices, quantity, price and amount all show the same placeholder
                 ' text.
-                Me.txtQuantity.Text = .txtEmptyValue.Text
-                Me.txtPrice.Text = .txtEmptyValue.Text
-                Me.txtAmount.Text = .txtEmptyValue.Text
+                Me.txtQuantity.Text = .txtNoPriceText.Text
+                Me.txtPrice.Text = .txtNoPriceText.Text
+                Me.txtAmount.Text = .txtNoPriceText.Text
             End With
         End If
         ' _columnIndex is the row position read from dgvItems, and it moves by a stored step

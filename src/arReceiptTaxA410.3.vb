@@ -24,27 +24,27 @@ Partial Public Class arReceiptTaxA410
             objInvoiceDetail = InvoiceDetailFormHolder.Form
         Else
             Dim objDetail As frmInvoiceDetail = ReportContext.ActiveDocument.Current
-            If BoolConverter.Apply(objDetail._chkPrintMoney) Then
-                ProtectedSelfHolder040.Apply(Me.txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail._grandTotalTextBox)), StringTable2.GetString(9062)))
-                ProtectedSelfHolder040.Apply(Me.txtDiscount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail._discountTextBox)), StringTable2.GetString(9062)))
-                TextSetter.Apply(Me.txtCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(objDetail.CustomerComboBox), StringTable2.GetString(10647)))
-                ProtectedSelfHolder040.Apply(Me.txtTax, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail._vatTextBox)), StringTable2.GetString(9062)))
+            If BoolConverter.Apply(objDetail.chkShowAmounts) Then
+                ProtectedSelfHolder040.Apply(Me.txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtTotal)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Apply(Me.txtDiscount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtDiscountValue)), StringTable2.GetString(9062)))
+                TextSetter.Apply(Me.txtCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(objDetail.cboCustomer), StringTable2.GetString(10647)))
+                ProtectedSelfHolder040.Apply(Me.txtTax, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtTax)), StringTable2.GetString(9062)))
                 ProtectedSelfHolder040.Apply(Me.txtAdditions, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtAdditionsValue)), StringTable2.GetString(9062)))
-                If ReceiptHolder.Apply(objDetail._paymentTypeComboBox) = ResourceReader.ReadInt32(277284) Then
+                If ReceiptHolder.Apply(objDetail.cboPaymentType) = ResourceReader.ReadInt32(277284) Then
                     ' Net reads back the discount, tax and additions text set above, so those
                     ' lines must run first. For this payment type additions are also
                     ' subtracted: total 1000, discount 50, tax 150 and additions 20 give 780.
-                    ProtectedSelfHolder040.Apply(Me.txtNet, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail._grandTotalTextBox)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtDiscount)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtTax)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtAdditions)), StringTable2.GetString(9062)))
+                    ProtectedSelfHolder040.Apply(Me.txtNet, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtTotal)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtDiscount)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtTax)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtAdditions)), StringTable2.GetString(9062)))
                 Else
                     ' For other payment types additions stay out of net, so the same figures
                     ' give 800.
-                    ProtectedSelfHolder040.Apply(Me.txtNet, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail._grandTotalTextBox)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtDiscount)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtTax)), StringTable2.GetString(9062)))
+                    ProtectedSelfHolder040.Apply(Me.txtNet, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtTotal)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtDiscount)) - DoubleConverter.Invoke(TextConverter.Apply(Me.txtTax)), StringTable2.GetString(9062)))
                 End If
-                ProtectedSelfHolder040.Apply(Me.txtPaid, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtAmountPaid)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Apply(Me.txtPaid, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtPaid)), StringTable2.GetString(9062)))
                 ' The amount in words is built from the txtPaid text set just above, so it
                 ' must follow that line.
                 ProtectedSelfHolder040.Apply(Me.txtPaidInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Apply(Me.txtPaid)))))
-                If BoolConverter.Apply(objDetail._chkPrintDescription) Then
+                If BoolConverter.Apply(objDetail.chkShowNotes) Then
                     ' Notes appear only when chkShowNotes is checked. Otherwise the field is
                     ' emptied so no earlier text remains.
                     ProtectedSelfHolder040.Apply(Me.txtNotes, DayHolder.Invoke("", PolicyHolder.Apply(SelfHolder042.Invoke(Holder045.Apply(objDetail._remarkTextBox)), StringTable2.GetString(232), "")))
@@ -56,7 +56,7 @@ Partial Public Class arReceiptTaxA410
                 ' the customer line is still filled.
                 ProtectedSelfHolder040.Apply(Me.txtTotal, Holder045.Apply(objDetail.txtEmptyValue))
                 ProtectedSelfHolder040.Apply(Me.txtDiscount, Holder045.Apply(objDetail.txtEmptyValue))
-                TextSetter.Apply(Me.txtCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(objDetail.CustomerComboBox), StringTable2.GetString(10647)))
+                TextSetter.Apply(Me.txtCustomer, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Apply(objDetail.cboCustomer), StringTable2.GetString(10647)))
                 ProtectedSelfHolder040.Apply(Me.txtTax, Holder045.Apply(objDetail.txtEmptyValue))
                 ProtectedSelfHolder040.Apply(Me.txtAdditions, Holder045.Apply(objDetail.txtEmptyValue))
                 ProtectedSelfHolder040.Apply(Me.txtNet, Holder045.Apply(objDetail.txtEmptyValue))
@@ -79,8 +79,8 @@ Partial Public Class arReceiptTaxA410
             If RecordStore.Product.ShowHeaderNote Then
                 ' The header note is filled only when ShowHeaderNote is set and the check of
                 ' HeaderNote against an empty string passes.
-                If If(SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.HeaderText2), "", ResourceReader.ReadInt32(277304) <> 0) = ResourceReader.ReadInt32(277308), 1, 0) = ResourceReader.ReadInt32(277312) Then
-                    TextSetter.Apply(Me.lblHeaderNote, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Product.HeaderText2, StringTable2.GetString(24774)))
+                If If(SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.HeaderNote), "", ResourceReader.ReadInt32(277304) <> 0) = ResourceReader.ReadInt32(277308), 1, 0) = ResourceReader.ReadInt32(277312) Then
+                    TextSetter.Apply(Me.lblHeaderNote, InstanceHolder095.Invoke(StringTable2.GetString(303845), RecordStore.Product.HeaderNote, StringTable2.GetString(24774)))
                     Holder0452.Apply(Me.lblHeaderNote, SharedHolder015.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(277316)))
                 End If
             End If
