@@ -9,9 +9,9 @@ Partial Public Class arQuotationA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
 #Region "Methods"
-    Private Sub FillReportFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FillReportFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageFooterBand.Format
         Dim iTotalisation As Integer
-        With frmQuotationDetail
+        With ReportContext.ActiveDocument.QuotationDetail
             ' CDbl raises an error on empty or non-numeric screen text, so every amount field must
             ' hold a number before the report is filled.
             txtTotalHT.Text = Format(CDbl(.txtNetTotal.Text), StringTable2.GetString(9062))
@@ -43,12 +43,12 @@ Partial Public Class arQuotationA401
                 txtReference.Text = ""
             End If
 
-            If RecordStore.Defaults.ShowLogo Then
+            If RecordStore.Product.ShowLogo Then
                 ' The logo path is the base folder joined to the configured file name; when that
                 ' file is missing, no image is loaded.
-                If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
+                If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                     ' Image.FromFile keeps the file locked while the image is held.
-                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
+                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                     picLogo.Visible = ResourceReader.ReadInt32(171628) <> 0
                 Else
                     picLogo.Visible = ResourceReader.ReadInt32(171632) <> 0
@@ -57,14 +57,14 @@ Partial Public Class arQuotationA401
                 picLogo.Visible = ResourceReader.ReadInt32(171636) <> 0
             End If
 
-            If RecordStore.Defaults.AfficherTampon Then
-                If If(StrComp(Trim(RecordStore.Defaults.TexteTampon), "", If(ResourceReader.ReadInt32(171640) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(171644), 1, 0) = ResourceReader.ReadInt32(171648) Then
-                    lblTampon.Text = StringTable2.GetString(303845) & RecordStore.Defaults.TexteTampon & StringTable2.GetString(24774)
+            If RecordStore.Product.ShowStamp Then
+                If If(StrComp(Trim(RecordStore.Product.StampText), "", If(ResourceReader.ReadInt32(171640) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(171644), 1, 0) = ResourceReader.ReadInt32(171648) Then
+                    lblTampon.Text = StringTable2.GetString(303845) & RecordStore.Product.StampText & StringTable2.GetString(24774)
                     lblTampon.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(171652))
                 End If
             End If
 
-            If RecordStore.Defaults.ShowDate Then
+            If RecordStore.Product.ShowDate Then
                 lblDate.Text = Format(.dtpDateQuotation.Value, StringTable2.GetString(22572))
                 lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(171656))
             End If
@@ -88,13 +88,13 @@ Partial Public Class arQuotationA401
             End If
         End With
 
-        iTotalisation = frmQuotationDetail.cboTotalisation.SelectedIndex
+        iTotalisation = ReportContext.ActiveDocument.QuotationDetail.cboTotalisation.SelectedIndex
         ' The closing text depends only on the totalisation selection; the delay from the screen
         ' is inserted in either case.
         If iTotalisation = ResourceReader.ReadInt32(171716) Then
-            lblConditions.Text = StringTable2.GetString(323279) & frmQuotationDetail.txtDeliveryTerms.Text & StringTable2.GetString(10647)
+            lblConditions.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtDeliveryTerms.Text & StringTable2.GetString(10647)
         Else
-            lblConditions.Text = StringTable2.GetString(295544) & frmQuotationDetail.txtDeliveryTerms.Text & StringTable2.GetString(10647)
+            lblConditions.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.QuotationDetail.txtDeliveryTerms.Text & StringTable2.GetString(10647)
         End If
     End Sub
 

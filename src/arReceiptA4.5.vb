@@ -202,7 +202,7 @@ Partial Public Class arReceiptA4
         invoice = ReportContext.ActiveDocument.InvoiceDetail
         ProtectedSelfHolder040.Invoke(Me.txtDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ' The description goes to both txtDescription and rtbDescription. Only rtbDescription's
-        ' visibility is tied to chkShowDescription below.
+        ' visibility is tied to _chkPrintDescription below.
         ClosingHolder.Invoke(Me.rtbDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ProtectedSelfHolder040.Invoke(Me.txtCheckNumber, SelfHolder042.Apply(Holder045.Invoke(invoice._bankRefTextBox)))
         ' txtAmount is blanked explicitly when this check fails, so a value left from an earlier
@@ -220,7 +220,7 @@ Partial Public Class arReceiptA4
         If SlotHolder078.Apply(PloverHolder.Invoke(invoice._customerNameTextBox), ResourceReader.ReadInt32(182512), ResourceReader.ReadInt32(182516) <> 0) Then
             ProtectedSelfHolder040.Invoke(Me.txtAddressValue, Holder045.Invoke(invoice._addressTextBox))
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtAccountNumber, DayHolder.Apply("", Holder045.Invoke(invoice.txtAccountNo)))
+        ProtectedSelfHolder040.Invoke(Me.txtAccountNumber, DayHolder.Apply("", Holder045.Invoke(invoice.txtBankAccountNo)))
         ProtectedSelfHolder040.Invoke(Me.txtBankName, DayHolder.Apply("", Holder045.Invoke(invoice._bankComboBox)))
         ' The due date passes through more conversions than the invoice date on the next line
         ' before formatting. Each date uses its own configured DateFormat entry.
