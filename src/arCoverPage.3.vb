@@ -25,19 +25,19 @@ Partial Public Class arCoverPage
         ' Every field is blanked first, so anything left unassigned prints empty instead of
         ' keeping earlier text. This covers the postal code boxes when there is no postal code,
         ' and rtfComment and txtFooter, which are never set.
-        BusinessNameCoverBox.Text = ""
-        AddressCoverBox.Text = ""
-        CNameCoverBox.Text = ""
-        CAddressCoverBox.Text = ""
-        PostCode1Label.Text = ""
-        PostCode2Label.Text = ""
-        PostCode3Label.Text = ""
-        PostCode4Label.Text = ""
-        PostCode5Label.Text = ""
+        txtCompanyName.Text = ""
+        txtCompanyAddress.Text = ""
+        txtClientName.Text = ""
+        txtClientAddress.Text = ""
+        lblPostalCode1.Text = ""
+        lblPostalCode2.Text = ""
+        lblPostalCode3.Text = ""
+        lblPostalCode4.Text = ""
+        lblPostalCode5.Text = ""
         rtfComment.Text = ""
         txtAccountNumber.Text = ""
         txtReference.Text = ""
-        NetTotalBox.Text = ""
+        txtAmount.Text = ""
         txtDescription.Text = ""
         txtTitle.Text = StringTable2.GetString(10638)
         txtFooter.Text = ""
@@ -45,110 +45,110 @@ Partial Public Class arCoverPage
         ' My.Forms returns the form's default instance and creates a blank one if none exists. The
         ' invoice must therefore be open in that default instance, or every client field below
         ' reads empty.
-        Dim frmDetail As frmInvoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
+        Dim frmDetail As frmInvoiceDetail = My.Forms.frmInvoiceDetail
 
         ' The company code and its surrounding text are added only when a code exists.
-        If RecordStore.Product.TaxNumber <> "" Then
-            BusinessNameCoverBox.Text = "" & Trim(RecordStore.Product.CompanyName) & StringTable2.GetString(344) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
+        If RecordStore.Defaults.CompanyCode <> "" Then
+            txtCompanyName.Text = "" & Trim(RecordStore.Defaults.CompanyName) & StringTable2.GetString(344) & RecordStore.Defaults.CompanyCode & StringTable2.GetString(24774)
         Else
-            BusinessNameCoverBox.Text = "" & Trim(RecordStore.Product.CompanyName)
+            txtCompanyName.Text = "" & Trim(RecordStore.Defaults.CompanyName)
         End If
 
         phoneText = String.Empty
         If RecordStore.Defaults.UseEnglish Then
-            If RecordStore.Product.Phone <> "" Then
-                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Phone
+            If RecordStore.Defaults.Phone <> "" Then
+                phoneText = StringTable2.GetString(295710) & RecordStore.Defaults.Phone
             Else
                 phoneText = ""
             End If
         Else
-            If RecordStore.Product.Phone <> "" Then
-                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Phone
+            If RecordStore.Defaults.Phone <> "" Then
+                phoneText = StringTable2.GetString(295765) & RecordStore.Defaults.Phone
             Else
                 phoneText = ""
             End If
         End If
 
         contactText = String.Empty
-        If RecordStore.Product.Fax <> "" And RecordStore.Product.Email <> "" Then
-            contactText = "" & RecordStore.Product.Fax & StringTable2.GetString(130359) & RecordStore.Product.Email
-        ElseIf RecordStore.Product.Fax <> "" And RecordStore.Product.Email = "" Then
-            contactText = "" & RecordStore.Product.Fax
-        ElseIf RecordStore.Product.Fax = "" And RecordStore.Product.Email <> "" Then
-            contactText = "" & RecordStore.Product.Email
+        If RecordStore.Defaults.Fax <> "" And RecordStore.Defaults.Email <> "" Then
+            contactText = "" & RecordStore.Defaults.Fax & StringTable2.GetString(130359) & RecordStore.Defaults.Email
+        ElseIf RecordStore.Defaults.Fax <> "" And RecordStore.Defaults.Email = "" Then
+            contactText = "" & RecordStore.Defaults.Fax
+        ElseIf RecordStore.Defaults.Fax = "" And RecordStore.Defaults.Email <> "" Then
+            contactText = "" & RecordStore.Defaults.Email
         End If
 
         ' The separator layout depends on the language setting and on whether the trimmed province
         ' matches one specific table string.
         If RecordStore.Defaults.UseEnglish Then
-            If Trim(RecordStore.Product.Provincia) = StringTable2.GetString(109006) Then
-                AddressCoverBox.Text = "" & RecordStore.Product.Address & StringTable2.GetString(308861) & Trim(RecordStore.Product.City) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
+            If Trim(RecordStore.Defaults.Province) = StringTable2.GetString(109006) Then
+                txtCompanyAddress.Text = "" & RecordStore.Defaults.Address & StringTable2.GetString(308861) & Trim(RecordStore.Defaults.City) & StringTable2.GetString(69588) & Trim(RecordStore.Defaults.Province) & StringTable2.GetString(130359) & Trim(RecordStore.Defaults.PostalCode) & StringTable2.GetString(130359) & phoneText
             Else
-                AddressCoverBox.Text = "" & Trim(RecordStore.Product.Address) & StringTable2.GetString(308872) & Trim(RecordStore.Product.City) & StringTable2.GetString(69581) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
+                txtCompanyAddress.Text = "" & Trim(RecordStore.Defaults.Address) & StringTable2.GetString(308872) & Trim(RecordStore.Defaults.City) & StringTable2.GetString(69581) & Trim(RecordStore.Defaults.Province) & StringTable2.GetString(130359) & Trim(RecordStore.Defaults.PostalCode) & StringTable2.GetString(130359) & phoneText
             End If
         Else
-            AddressCoverBox.Text = "" & RecordStore.Product.Address & StringTable2.GetString(130359) & Trim(RecordStore.Product.City) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
+            txtCompanyAddress.Text = "" & RecordStore.Defaults.Address & StringTable2.GetString(130359) & Trim(RecordStore.Defaults.City) & StringTable2.GetString(69588) & Trim(RecordStore.Defaults.Province) & StringTable2.GetString(69588) & Trim(RecordStore.Defaults.PostalCode) & StringTable2.GetString(130359) & phoneText
         End If
 
-        CNameCoverBox.Text = frmDetail._customerNameTextBox.Text
-        clientAddress = Trim(frmDetail._customerAddressTextBox.Text)
+        txtClientName.Text = frmDetail.txtClientName.Text
+        clientAddress = Trim(frmDetail.txtAddress.Text)
         clientCity = Trim(frmDetail._customerAmphurTextBox.Text)
-        clientProvince = Trim(frmDetail._customerProvinceTextBox.Text)
-        clientPostalCode = Trim(frmDetail._customerPostCodeTextBox.Text)
+        clientProvince = Trim(frmDetail.txtProvince.Text)
+        clientPostalCode = Trim(frmDetail.txtPostalCode.Text)
         clientCountry = Trim(frmDetail.txtCountry.Text)
 
         If frmDetail.chkFullAddress.Checked Then
-            If frmDetail._customerEnglishCheckBox.Checked Then
+            If frmDetail.chkEnglishFormat.Checked Then
                 ' Each separator is added only next to a non-empty part, so a missing city or
                 ' province leaves no stray separator.
                 If clientCity <> "" And clientProvince <> "" Then
-                    CAddressCoverBox.Text = clientAddress & StringTable2.GetString(69574) & clientCity & StringTable2.GetString(69581) & clientProvince
+                    txtClientAddress.Text = clientAddress & StringTable2.GetString(69574) & clientCity & StringTable2.GetString(69581) & clientProvince
                 ElseIf clientCity <> "" And clientProvince = "" Then
-                    CAddressCoverBox.Text = clientAddress & StringTable2.GetString(69574) & clientCity
+                    txtClientAddress.Text = clientAddress & StringTable2.GetString(69574) & clientCity
                 ElseIf clientCity = "" And clientProvince <> "" Then
-                    CAddressCoverBox.Text = clientAddress & StringTable2.GetString(69581) & clientProvince
+                    txtClientAddress.Text = clientAddress & StringTable2.GetString(69581) & clientProvince
                 Else
-                    CAddressCoverBox.Text = clientAddress
+                    txtClientAddress.Text = clientAddress
                 End If
             Else
                 If clientCity <> "" And clientProvince <> "" Then
-                    CAddressCoverBox.Text = clientAddress & StringTable2.GetString(69591) & clientCity & StringTable2.GetString(69588) & clientProvince
+                    txtClientAddress.Text = clientAddress & StringTable2.GetString(69591) & clientCity & StringTable2.GetString(69588) & clientProvince
                 ElseIf clientCity <> "" And clientProvince = "" Then
-                    CAddressCoverBox.Text = clientAddress & StringTable2.GetString(69591) & clientCity
+                    txtClientAddress.Text = clientAddress & StringTable2.GetString(69591) & clientCity
                 ElseIf clientCity = "" And clientProvince <> "" Then
-                    CAddressCoverBox.Text = clientAddress & StringTable2.GetString(69588) & clientProvince
+                    txtClientAddress.Text = clientAddress & StringTable2.GetString(69588) & clientProvince
                 Else
-                    CAddressCoverBox.Text = clientAddress
+                    txtClientAddress.Text = clientAddress
                 End If
             End If
         Else
             ' Without the full-address option the parts are joined unconditionally, so separators
             ' still appear when city or province is blank.
-            CAddressCoverBox.Text = clientAddress & StringTable2.GetString(130359) & clientCity & StringTable2.GetString(69588) & clientProvince
+            txtClientAddress.Text = clientAddress & StringTable2.GetString(130359) & clientCity & StringTable2.GetString(69588) & clientProvince
         End If
 
         ' Mid returns an empty string when the start position is past the end of the text, so a
         ' short postal code leaves the later boxes blank instead of failing.
-        If frmDetail._customerPostCodeTextBox.Text <> "" Then
-            PostCode1Label.Text = Mid(frmDetail._customerPostCodeTextBox.Text, ResourceReader.ReadInt32(159304), ResourceReader.ReadInt32(159308))
-            PostCode2Label.Text = Mid(frmDetail._customerPostCodeTextBox.Text, ResourceReader.ReadInt32(159312), ResourceReader.ReadInt32(159316))
-            PostCode3Label.Text = Mid(frmDetail._customerPostCodeTextBox.Text, ResourceReader.ReadInt32(159320), ResourceReader.ReadInt32(159324))
-            PostCode4Label.Text = Mid(frmDetail._customerPostCodeTextBox.Text, ResourceReader.ReadInt32(159328), ResourceReader.ReadInt32(159332))
-            PostCode5Label.Text = Mid(frmDetail._customerPostCodeTextBox.Text, ResourceReader.ReadInt32(159336), ResourceReader.ReadInt32(159340))
+        If frmDetail.txtPostalCode.Text <> "" Then
+            lblPostalCode1.Text = Mid(frmDetail.txtPostalCode.Text, ResourceReader.ReadInt32(159304), ResourceReader.ReadInt32(159308))
+            lblPostalCode2.Text = Mid(frmDetail.txtPostalCode.Text, ResourceReader.ReadInt32(159312), ResourceReader.ReadInt32(159316))
+            lblPostalCode3.Text = Mid(frmDetail.txtPostalCode.Text, ResourceReader.ReadInt32(159320), ResourceReader.ReadInt32(159324))
+            lblPostalCode4.Text = Mid(frmDetail.txtPostalCode.Text, ResourceReader.ReadInt32(159328), ResourceReader.ReadInt32(159332))
+            lblPostalCode5.Text = Mid(frmDetail.txtPostalCode.Text, ResourceReader.ReadInt32(159336), ResourceReader.ReadInt32(159340))
         End If
 
-        txtAccountNumber.Text = frmDetail._customerIdTextBox.Text
+        txtAccountNumber.Text = frmDetail.txtAccountNumber.Text
         ' The test uses the untrimmed text, so a reference of only spaces prints as an empty
         ' string instead of the fallback.
-        If frmDetail._referenceDocTextBox.Text = "" Then
+        If frmDetail.txtReference.Text = "" Then
             txtReference.Text = StringTable2.GetString(3428)
         Else
-            txtReference.Text = "" & Trim(frmDetail._referenceDocTextBox.Text)
+            txtReference.Text = "" & Trim(frmDetail.txtReference.Text)
         End If
         ' CDbl throws if the amount box is empty or not numeric, so the amount must parse before
         ' the report runs.
-        NetTotalBox.Text = Format(CDbl(frmDetail._netTotalTextBox.Text), StringTable2.GetString(9062))
-        txtDescription.Text = frmDetail.DescriptionTextBox.Text
+        txtAmount.Text = Format(CDbl(frmDetail._netTotalTextBox.Text), StringTable2.GetString(9062))
+        txtDescription.Text = frmDetail.txtDescription.Text
     End Sub
 
 End Class

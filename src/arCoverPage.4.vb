@@ -13,22 +13,22 @@ Partial Public Class arCoverPage
     ''' </summary>
     Private Sub FillInvoiceFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         Dim sMemo, sBuyer, sDueDate, sNet As String
-        With Support.ReportContext.ActiveDocument.InvoiceDetail
-            lblCustomerName.Text = .CustomerComboBox.Text
-            If .ApplyTaxCheckBox.Checked Then
+        With My.Forms.frmInvoiceDetail
+            lblCustomerName.Text = .cboCustomer.Text
+            If .chkSalesTax.Checked Then
                 txtSalesTaxBase.Visible = True
                 lblSalesTaxBase.Visible = True
             Else
                 txtSalesTaxBase.Visible = False
                 lblSalesTaxBase.Visible = False
             End If
-            InvoiceIdCover1Box.Text = Trim(._invoiceIdTextBox.Text)
-            txtPO_No.Text = Trim(.NotesTextBox.Text)
+            txtInvoiceNumberAndDate.Text = Trim(.txtInvoiceNumber.Text)
+            txtPO_No.Text = Trim(.txtMemo.Text)
 
-            sMemo = Trim(.NotesTextBox.Text)
-            sBuyer = Trim(._customerFullNameTextBox.Text)
-            sNet = Trim(.PaymentTermsComboBox.Text)
-            sDueDate = Trim(._dateDuePicker.Text)
+            sMemo = Trim(.txtMemo.Text)
+            sBuyer = Trim(.txtBuyer.Text)
+            sNet = Trim(.txtNet.Text)
+            sDueDate = Trim(.txtDueDate.Text)
             If .chkShowBuyerAndNet.Checked = True Then
                 If .chkPipeSeparator.Checked = True Then
                     ' The pipe variant puts no space before the first separator. The buyer
@@ -62,22 +62,22 @@ Partial Public Class arCoverPage
             ' Mid returns an empty string past the end, so a code shorter than five characters
             ' leaves the later boxes blank. Characters after the fifth are dropped. An empty
             ' code leaves the boxes unchanged.
-            If ._dateDuePicker.Text <> "" Then
-                lblDueDate1.Text = Mid(._dateDuePicker.Text, 1, 1)
-                lblDueDate2.Text = Mid(._dateDuePicker.Text, 2, 1)
-                lblDueDate3.Text = Mid(._dateDuePicker.Text, 3, 1)
-                lblDueDate4.Text = Mid(._dateDuePicker.Text, 4, 1)
-                lblDueDate5.Text = Mid(._dateDuePicker.Text, 5, 1)
+            If .txtDueDate.Text <> "" Then
+                lblDueDate1.Text = Mid(.txtDueDate.Text, 1, 1)
+                lblDueDate2.Text = Mid(.txtDueDate.Text, 2, 1)
+                lblDueDate3.Text = Mid(.txtDueDate.Text, 3, 1)
+                lblDueDate4.Text = Mid(.txtDueDate.Text, 4, 1)
+                lblDueDate5.Text = Mid(.txtDueDate.Text, 5, 1)
             End If
             txtShipVia.Text = Trim(.txtShipVia.Text)
         End With
 
-        If Support.ReportContext.ActiveDocument.InvoiceDetail.DiscountCheckBox.Checked Then
+        If My.Forms.frmInvoiceDetail.chkDiscount.Checked Then
             lblDiscount.Visible = True
             txtDiscount.Visible = True
             ' CDbl throws if the discount text is empty or not numeric while the box is
             ' checked. Example: 1234.5 becomes "1,234.50".
-            txtDiscount.Text = Format(CDbl(Support.ReportContext.ActiveDocument.InvoiceDetail._discountTextBox.Text), "#,##0.00")
+            txtDiscount.Text = Format(CDbl(My.Forms.frmInvoiceDetail.txtDiscount.Text), "#,##0.00")
         Else
             lblDiscount.Visible = False
             txtDiscount.Visible = False
@@ -85,7 +85,7 @@ Partial Public Class arCoverPage
         End If
 
         'Invoice Total
-        txtInvoiceTotal.Text = Support.ReportContext.ActiveDocument.InvoiceDetail.TotalAmountLabel.Text
+        txtInvoiceTotal.Text = My.Forms.frmInvoiceDetail.lblInvoiceTotal.Text
     End Sub
 
     Private Sub OnDetailNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.BeforePrint
