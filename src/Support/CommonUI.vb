@@ -53,4 +53,11 @@ Friend NotInheritable Class CommonUI
         End Using
         Return count
     End Function
+
+    ''' <summary>
+    ''' The amount spelled out in words (StaffRoster.AmountToWords) in the program's character set.
+    ''' </summary>
+    Friend Shared Function AmountInWords(ByVal amount As Object) As String
+        Return Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(amount)))
+    End Function
 End Class

@@ -59,6 +59,26 @@ Namespace DataDynamics.ActiveReports
         Public Property Visible As Boolean = True
         Public Property Tag As Object
 
+        ' The left edge under its other name, and the width and height as one size.
+        Public Property X As Single
+            Get
+                Return Left
+            End Get
+            Set(ByVal value As Single)
+                Left = value
+            End Set
+        End Property
+
+        Public Property Size As SizeF
+            Get
+                Return New SizeF(Width, Height)
+            End Get
+            Set(ByVal value As SizeF)
+                Width = value.Width
+                Height = value.Height
+            End Set
+        End Property
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
