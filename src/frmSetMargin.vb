@@ -91,14 +91,14 @@ Public Class frmSetMargin
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
         ' The preview is rebuilt only when the invoice grid has more than one row and the selected
         ' receipt form is the 5-layer one (index 0).
-        If ARZ._dataGridView.RowCount > 1 Then
-            Select Case ARZ._printFormatComboBox.SelectedIndex
+        If ARZ.GridViewDetail.RowCount > 1 Then
+            Select Case ARZ.cboReceiptForm.SelectedIndex
                 Case 0
                     Dim oARZ As arReceiptForm5Layer = New arReceiptForm5Layer
                     oARZ.Run()
                     ' Zoom goes back to 100% for each rebuilt document.
-                    ARZ._viewerOne.ReportViewer.Zoom = 1.0F
-                    ARZ._viewerOne.Document = oARZ.Document
+                    ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
+                    ARZ.ReceiptViewer.Document = oARZ.Document
             End Select
             ' Here the value is saved only inside the row check. CStr uses the current culture's
             ' decimal separator.
@@ -122,13 +122,13 @@ Public Class frmSetMargin
         ' This value is saved on every entry, whatever the invoice grid holds.
         SettingsStore.Write("Margin", "Top5Layer2", CStr(AppFlags.Top5Layer2))
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
-        If ARZ._dataGridView.RowCount > 1 Then
-            Select Case ARZ._printFormatComboBox.SelectedIndex
+        If ARZ.GridViewDetail.RowCount > 1 Then
+            Select Case ARZ.cboReceiptForm.SelectedIndex
                 Case 0
                     Dim oARZ As arReceiptForm5Layer = New arReceiptForm5Layer
                     oARZ.Run()
-                    ARZ._viewerOne.ReportViewer.Zoom = 1.0F
-                    ARZ._viewerOne.Document = oARZ.Document
+                    ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
+                    ARZ.ReceiptViewer.Document = oARZ.Document
             End Select
         End If
         ARZ = Nothing
@@ -151,14 +151,14 @@ Public Class frmSetMargin
             Top6Layer1Input.Value = 0
         End If
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
-        If ARZ._dataGridView.RowCount > 1 Then
-            Select Case ARZ._printFormatComboBox.SelectedIndex
+        If ARZ.GridViewDetail.RowCount > 1 Then
+            Select Case ARZ.cboReceiptForm.SelectedIndex
                 ' Index 1 is the 6-layer receipt form.
                 Case 1
                     Dim oARZ As arReceiptForm6Layer = New arReceiptForm6Layer
                     oARZ.Run()
-                    ARZ._viewerOne.ReportViewer.Zoom = 1.0F
-                    ARZ._viewerOne.Document = oARZ.Document
+                    ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
+                    ARZ.ReceiptViewer.Document = oARZ.Document
             End Select
             SettingsStore.Write("Margin", "Top6Layer1", CStr(AppFlags.Top6Layer1))
         End If
@@ -183,13 +183,13 @@ Public Class frmSetMargin
         End If
         SettingsStore.Write("Margin", "Top6Layer2", CStr(AppFlags.Top6Layer2))
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
-        If ARZ._dataGridView.RowCount > 1 Then
-            Select Case ARZ._printFormatComboBox.SelectedIndex
+        If ARZ.GridViewDetail.RowCount > 1 Then
+            Select Case ARZ.cboReceiptForm.SelectedIndex
                 Case 1
                     Dim oARZ As arReceiptForm6Layer = New arReceiptForm6Layer
                     oARZ.Run()
-                    ARZ._viewerOne.ReportViewer.Zoom = 1.0F
-                    ARZ._viewerOne.Document = oARZ.Document
+                    ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
+                    ARZ.ReceiptViewer.Document = oARZ.Document
             End Select
         End If
         ARZ = Nothing
