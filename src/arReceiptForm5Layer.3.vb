@@ -47,7 +47,7 @@ Partial Public Class arReceiptForm5Layer
     Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _recordIndex = _recordIndex + Support.ConstantTable.ReadInt32(221264)
         ' The comparison is strict, so a record whose count equals the limit still prints.
-        If _recordIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.RecordLimitBox) Then
+        If _recordIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.PrintOptionsForm.RecordLimitBox) Then
             ' EOF is true whenever the stored value is nonzero.
             eArgs.EOF = Support.ConstantTable.ReadInt32(221268) <> 0
         Else
@@ -83,7 +83,7 @@ Partial Public Class arReceiptForm5Layer
             .Margins.Bottom = CmToInch(Support.ConstantTable.ReadSingle(221312))
             .Orientation = CType(Support.ConstantTable.ReadInt32(221316), PageOrientation)
 
-            Dim paperIndex As Integer = Support.ReceiptHolder.GetIndex(Support.ReportContext.ActiveDocument.Settings.PaperSizeBox)
+            Dim paperIndex As Integer = Support.ReceiptHolder.GetIndex(Support.ReportContext.ActiveDocument.PrintOptionsForm.PaperSizeBox)
             ' Paper kind and size change only for one paper index. For any other selection, the
             ' report keeps its existing paper settings.
             If paperIndex = Support.ConstantTable.ReadInt32(221320) Then
@@ -123,10 +123,10 @@ Partial Public Class arReceiptForm5Layer
 
         ' Each margin control is enabled when its stored value is nonzero.
         With Support.ReportContext.ActiveDocument.frmSetMargin
-            .Top5Layer1Input.Enabled = Support.ConstantTable.ReadInt32(221336) <> 0
-            .Top5Layer2Input.Enabled = Support.ConstantTable.ReadInt32(221340) <> 0
-            .Top6Layer1Input.Enabled = Support.ConstantTable.ReadInt32(221344) <> 0
-            .Top6Layer2Input.Enabled = Support.ConstantTable.ReadInt32(221348) <> 0
+            .MarginControl1.Enabled = Support.ConstantTable.ReadInt32(221336) <> 0
+            .MarginControl2.Enabled = Support.ConstantTable.ReadInt32(221340) <> 0
+            .MarginControl3.Enabled = Support.ConstantTable.ReadInt32(221344) <> 0
+            .MarginControl4.Enabled = Support.ConstantTable.ReadInt32(221348) <> 0
         End With
     End Sub
 

@@ -31,38 +31,38 @@ Partial Public Class arReceiptForm5Layer
             End With
         Else
             With frmInvoiceDetail
-                If ._chkPrintMoney.Checked Then
+                If .chkShowAmounts.Checked Then
                     ' CDbl throws if a form amount is empty or not numeric.
-                    txtSubTotal.Text = Format(CDbl(._netTotalTextBox.Text), StringTable2.GetString(9062))
-                    txtDiscount.Text = Format(CDbl(._discountTextBox.Text), StringTable2.GetString(9062))
-                    txtSpecialDiscount.Text = Format(CDbl(._specialDiscountTextBox.Text), StringTable2.GetString(9062))
+                    txtSubTotal.Text = Format(CDbl(.txtSubTotal.Text), StringTable2.GetString(9062))
+                    txtDiscount.Text = Format(CDbl(.txtDiscountAmount.Text), StringTable2.GetString(9062))
+                    txtSpecialDiscount.Text = Format(CDbl(.txtSpecialDiscount.Text), StringTable2.GetString(9062))
                     ' Overwrites the discount shown above with discount plus special discount; the
                     ' net amount below reads this field, so it must run first.
-                    txtDiscount.Text = Format(CDbl(._discountTextBox.Text) + CDbl(._specialDiscountTextBox.Text), StringTable2.GetString(9062))
-                    txtVat.Text = Format(CDbl(._vatTextBox.Text), StringTable2.GetString(9062))
-                    If ._taxTypeComboBox.SelectedIndex = ResourceReader.ReadInt32(221436) Then
+                    txtDiscount.Text = Format(CDbl(.txtDiscountAmount.Text) + CDbl(.txtSpecialDiscount.Text), StringTable2.GetString(9062))
+                    txtVat.Text = Format(CDbl(.txtVatAmount.Text), StringTable2.GetString(9062))
+                    If .cboVatType.SelectedIndex = ResourceReader.ReadInt32(221436) Then
                         ' When the VAT type matches the index read from resources, VAT is also
                         ' taken out of net: subtotal 100, discounts 10, VAT 9 gives 81, otherwise
                         ' 90.
-                        txtNetAmount.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDiscount.Text) - CDbl(txtVat.Text), StringTable2.GetString(9062))
+                        txtNetAmount.Text = Format(CDbl(.txtSubTotal.Text) - CDbl(txtDiscount.Text) - CDbl(txtVat.Text), StringTable2.GetString(9062))
                     Else
-                        txtNetAmount.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
+                        txtNetAmount.Text = Format(CDbl(.txtSubTotal.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                     End If
-                    txtGrandTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                    txtGrandTotal.Text = Format(CDbl(.txtGrandTotal.Text), StringTable2.GetString(9062))
                     ' Converts the formatted total, not the form's raw value.
                     txtGrandTotalLocal.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtGrandTotal.Text)))
                 Else
-                    txtSubTotal.Text = .txtEmptyValue.Text
-                    txtDiscount.Text = .txtEmptyValue.Text
-                    txtSpecialDiscount.Text = .txtEmptyValue.Text
-                    txtVat.Text = .txtEmptyValue.Text
-                    txtNetAmount.Text = .txtEmptyValue.Text
-                    txtGrandTotal.Text = .txtEmptyValue.Text
+                    txtSubTotal.Text = .txtEmptyAmount.Text
+                    txtDiscount.Text = .txtEmptyAmount.Text
+                    txtSpecialDiscount.Text = .txtEmptyAmount.Text
+                    txtVat.Text = .txtEmptyAmount.Text
+                    txtNetAmount.Text = .txtEmptyAmount.Text
+                    txtGrandTotal.Text = .txtEmptyAmount.Text
                     ' Hidden amounts use the form's placeholder, but the local total stays blank.
                     txtGrandTotalLocal.Text = ""
                 End If
-                If ._printRemarkCheckBox.Checked Then
-                    txtNote.Text = "" & Trim(._remarkTextBox.Text).Replace(StringTable2.GetString(232), "")
+                If .chkShowNote.Checked Then
+                    txtNote.Text = "" & Trim(.txtNote.Text).Replace(StringTable2.GetString(232), "")
                 Else
                     txtNote.Text = ""
                 End If

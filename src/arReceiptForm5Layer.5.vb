@@ -9,7 +9,7 @@ Partial Public Class arReceiptForm5Layer
         Dim invoiceDetail As frmInvoiceDetail
         ' The result picks one of three logo branches. matched is reused as a scratch flag in
         ' the phone and address sections, so its value here is not kept past the logo section.
-        Dim matched As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
+        Dim matched As Boolean = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim condition As Boolean
 
         ' Company logo
@@ -17,9 +17,9 @@ Partial Public Class arReceiptForm5Layer
             ' The configured logo file is loaded only when chkShowLogo on the open invoice
             ' detail screen is checked. Otherwise the fallback branch below runs, even though
             ' the file test passed.
-            condition = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            condition = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If condition Then
-                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
+                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(221464) <> 0)
                 AssetHolder2.Apply(picLogo)
                 ' Each logo branch sets the position and size of the company name and address
@@ -68,7 +68,7 @@ Partial Public Class arReceiptForm5Layer
         End If
 
         ' Company name
-        condition = If(SlotHolder106.Invoke(RecordStore.Product.TradeName, "", ResourceReader.ReadInt32(221532) <> 0) = ResourceReader.ReadInt32(221536), 1, 0) = ResourceReader.ReadInt32(221540)
+        condition = If(SlotHolder106.Invoke(RecordStore.Product.TradingName, "", ResourceReader.ReadInt32(221532) <> 0) = ResourceReader.ReadInt32(221536), 1, 0) = ResourceReader.ReadInt32(221540)
         If condition Then
             ' The array size and every slot index are read from ResourceReader. Adding a part
             ' means raising the size read as well, or the assignment throws
@@ -77,7 +77,7 @@ Partial Public Class arReceiptForm5Layer
             parts(ResourceReader.ReadInt32(221548)) = ""
             parts(ResourceReader.ReadInt32(221552)) = SelfHolder042.Invoke(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(221556)) = StringTable2.GetString(326890)
-            parts(ResourceReader.ReadInt32(221560)) = RecordStore.Product.TradeName
+            parts(ResourceReader.ReadInt32(221560)) = RecordStore.Product.TradingName
             parts(ResourceReader.ReadInt32(221564)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Apply(txtCompanyName, SharedHolder031.Invoke(parts))
         Else
@@ -90,7 +90,7 @@ Partial Public Class arReceiptForm5Layer
         phoneLine = String.Empty
         ' ShowPhoneLabels only chooses which label strings go in front of the numbers. Both
         ' label sets share the same three cases: both numbers, phone only, fax only.
-        condition = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(221568)
+        condition = If(RecordStore.Product.ShowPhoneLabels, 1, 0) = ResourceReader.ReadInt32(221568)
         If condition Then
             ' VB's And does not short-circuit, so both the Phone and the Fax test always run.
             ' Comparisons bind tighter than And, so each side is compared first.
@@ -147,7 +147,7 @@ Partial Public Class arReceiptForm5Layer
         End If
 
         ' Company address
-        condition = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(221764)
+        condition = If(RecordStore.Product.ShowPhoneLabels, 1, 0) = ResourceReader.ReadInt32(221764)
         If condition Then
             ' The City test picks between two sets of separators around Area and City. Both
             ' sets end with the same separator and phoneLine.
@@ -161,7 +161,7 @@ Partial Public Class arReceiptForm5Layer
                 parts(ResourceReader.ReadInt32(221796)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(221800)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(221804)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(221808)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(221808)) = SelfHolder042.Invoke(RecordStore.Product.PinCode)
                 ' phoneLine is appended after its separator even when it is empty.
                 parts(ResourceReader.ReadInt32(221812)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(221816)) = phoneLine
@@ -175,7 +175,7 @@ Partial Public Class arReceiptForm5Layer
                 parts(ResourceReader.ReadInt32(221840)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(221844)) = SelfHolder042.Invoke(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(221848)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(221852)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(221852)) = SelfHolder042.Invoke(RecordStore.Product.PinCode)
                 parts(ResourceReader.ReadInt32(221856)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(221860)) = phoneLine
                 ProtectedSelfHolder040.Apply(txtCompanyAddress, SharedHolder031.Invoke(parts))
@@ -189,7 +189,7 @@ Partial Public Class arReceiptForm5Layer
             parts(ResourceReader.ReadInt32(221884)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(221888)) = SelfHolder042.Invoke(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(221892)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(221896)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
+            parts(ResourceReader.ReadInt32(221896)) = SelfHolder042.Invoke(RecordStore.Product.PinCode)
             parts(ResourceReader.ReadInt32(221900)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(221904)) = phoneLine
             ProtectedSelfHolder040.Apply(txtCompanyAddress, SharedHolder031.Invoke(parts))
@@ -207,41 +207,41 @@ Partial Public Class arReceiptForm5Layer
 
         ' Invoice detail fields
         invoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Apply(txtCustomerName, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerNameTextBox)))
-        ProtectedSelfHolder040.Apply(txtCustomerAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._addressTextBox))))
-        ProtectedSelfHolder040.Apply(txtCustomerCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._customerAmphurTextBox))))
-        ProtectedSelfHolder040.Apply(txtCustomerState, DayHolder.Invoke("", Holder045.Apply(invoiceDetail._customerProvinceTextBox)))
+        ProtectedSelfHolder040.Apply(txtCustomerName, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtCustomerName)))
+        ProtectedSelfHolder040.Apply(txtCustomerAddress, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtCustomerAddress))))
+        ProtectedSelfHolder040.Apply(txtCustomerCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtCustomerCity))))
+        ProtectedSelfHolder040.Apply(txtCustomerState, DayHolder.Invoke("", Holder045.Apply(invoiceDetail.txtState)))
         ' txtCustomerAddress2 is assigned only when this test passes. Otherwise it keeps
         ' whatever text the layout already holds.
-        condition = SlotHolder078.Invoke(PloverHolder.Apply(invoiceDetail._addressTextBox), ResourceReader.ReadInt32(221932), ResourceReader.ReadInt32(221936) <> 0)
+        condition = SlotHolder078.Invoke(PloverHolder.Apply(invoiceDetail.txtCustomerAddress), ResourceReader.ReadInt32(221932), ResourceReader.ReadInt32(221936) <> 0)
         If condition Then
-            ProtectedSelfHolder040.Apply(txtCustomerAddress2, Holder045.Apply(invoiceDetail._addressTextBox))
+            ProtectedSelfHolder040.Apply(txtCustomerAddress2, Holder045.Apply(invoiceDetail.txtCompanyAddress))
         End If
-        ProtectedSelfHolder040.Apply(txtCustomerPhone, DayHolder.Invoke("", Holder045.Apply(invoiceDetail._telephoneTextBox)))
+        ProtectedSelfHolder040.Apply(txtCustomerPhone, DayHolder.Invoke("", Holder045.Apply(invoiceDetail.txtPhone)))
         condition = If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._telephoneTextBox)), "", ResourceReader.ReadInt32(221940) <> 0) = ResourceReader.ReadInt32(221944), 1, 0) = ResourceReader.ReadInt32(221948)
         If condition Then
             ' Reads txtCustomerPhone back, so it has to follow the assignment above, or the
             ' mobile number would be appended to stale text.
             ProtectedSelfHolder040.Apply(txtCustomerPhone, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerPhone), StringTable2.GetString(326948), SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._telephoneTextBox))))
         End If
-        ProtectedSelfHolder040.Apply(txtInvoiceNo, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._invoiceIdTextBox)))
-        ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._referenceDocTextBox)))
+        ProtectedSelfHolder040.Apply(txtInvoiceNo, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtBillNo)))
+        ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtReference)))
         ' Both dates are formatted with a Microsoft.VisualBasic DateFormat read from
         ' resources. The invoice date passes through extra conversions before formatting, and
         ' the due date does not, so a change to one does not carry over to the other.
-        ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceDetail._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(221952), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceDetail._dateDuePicker), CType(ResourceReader.ReadInt32(221956), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(221952), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpDueDate), CType(ResourceReader.ReadInt32(221956), DateFormat))))
 
         ' The display flag for each date comes from its checkbox on the invoice detail screen.
         ' Both outcomes read their flag from resources, so the checkbox decides which value is
         ' applied.
-        condition = BoolConverter.Apply(invoiceDetail._dateInvoiceCheckBox)
+        condition = BoolConverter.Apply(invoiceDetail.chkInvoiceDate)
         If condition Then
             Holder009.Apply(txtInvoiceDate, ResourceReader.ReadInt32(221960) <> 0)
         Else
             Holder009.Apply(txtInvoiceDate, ResourceReader.ReadInt32(221964) <> 0)
         End If
-        condition = BoolConverter.Apply(invoiceDetail._dateDueCheckBox)
+        condition = BoolConverter.Apply(invoiceDetail.chkDueDate)
         If condition Then
             Holder009.Apply(txtDueDate, ResourceReader.ReadInt32(221968) <> 0)
         Else
