@@ -13,34 +13,34 @@ Partial Public Class arReceiptForm6Layer
 
         ProtectedSelfHolder040.Invoke(Me.txtNo, DayHolder.Call(SelfHolder007.Call(_pageIndex), StringTable2.GetString(3425)))
 
-        With ReportContext.ActiveDocument.InvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceForm
             If BoolConverter.Invoke(.IsLayerMode) Then
-                ProtectedSelfHolder040.Invoke(Me.txtDesc, InstanceHolder095.Call(SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222872))))), StringTable2.GetString(69588), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222876)))))))
+                ProtectedSelfHolder040.Invoke(Me.txtDesc, InstanceHolder095.Call(SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222872))))), StringTable2.GetString(69588), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222876)))))))
             Else
-                ProtectedSelfHolder040.Invoke(Me.txtDesc, SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222880))))))
+                ProtectedSelfHolder040.Invoke(Me.txtDesc, SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222880))))))
             End If
 
             ' This must run after txtDesc is set above, because it appends to the current text
             ' instead of replacing it.
-            If If(SlotHolder106.Call(SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222884))))), "", ResourceReader.ReadInt32(222888) <> 0) = ResourceReader.ReadInt32(222892), 1, 0) = ResourceReader.ReadInt32(222896) Then
-                ProtectedSelfHolder040.Invoke(Me.txtDesc, InstanceHolder095.Call(TextConverter.Invoke(Me.txtDesc), StringTable2.GetString(130359), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222900)))))))
+            If If(SlotHolder106.Call(SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222884))))), "", ResourceReader.ReadInt32(222888) <> 0) = ResourceReader.ReadInt32(222892), 1, 0) = ResourceReader.ReadInt32(222896) Then
+                ProtectedSelfHolder040.Invoke(Me.txtDesc, InstanceHolder095.Call(TextConverter.Invoke(Me.txtDesc), StringTable2.GetString(130359), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222900)))))))
             End If
 
-            ProtectedSelfHolder040.Invoke(Me.txtQuantity, InstanceHolder095.Call(SlotHolder026.Call(MemoryPool.Call(LedgerHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222904))))), StringTable2.GetString(9062)), StringTable2.GetString(69588), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222908)))))))
+            ProtectedSelfHolder040.Invoke(Me.txtQuantity, InstanceHolder095.Call(SlotHolder026.Call(MemoryPool.Call(LedgerHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222904))))), StringTable2.GetString(9062)), StringTable2.GetString(69588), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222908)))))))
         End With
 
-        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney) Then
+        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.ShowPrices) Then
 
-            With ReportContext.ActiveDocument.InvoiceDetail
-                ProtectedSelfHolder040.Invoke(Me.txtPrice, SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222912)))), StringTable2.GetString(9062)))
+            With ReportContext.ActiveDocument.InvoiceForm
+                ProtectedSelfHolder040.Invoke(Me.txtPrice, SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222912)))), StringTable2.GetString(9062)))
 
-                If BatchHolder2.Invoke(ReportContext.ActiveDocument.InvoiceDetail.ShowDiscount) Then
-                    ProtectedSelfHolder040.Invoke(Me.txtDiscount, SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222916)))), StringTable2.GetString(9062)))
+                If BatchHolder2.Invoke(ReportContext.ActiveDocument.InvoiceForm.ShowDiscount) Then
+                    ProtectedSelfHolder040.Invoke(Me.txtDiscount, SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222916)))), StringTable2.GetString(9062)))
                 Else
-                    ProtectedSelfHolder040.Invoke(Me.txtDiscount, SharedHolder062.Call(DogwoodHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222920))), StringTable2.GetString(10647))))
+                    ProtectedSelfHolder040.Invoke(Me.txtDiscount, SharedHolder062.Call(DogwoodHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222920))), StringTable2.GetString(10647))))
                 End If
 
-                ProtectedSelfHolder040.Invoke(Me.txtTotal, SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _rowCount)), ResourceReader.ReadInt32(222924)))), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(Me.txtTotal, SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222924)))), StringTable2.GetString(9062)))
             End With
 
             ' Sums the line total after it is formatted into txtTotal, so the sum uses the text as
@@ -51,10 +51,10 @@ Partial Public Class arReceiptForm6Layer
 
             ' When prices are hidden, all three money fields get the form's blank value. Otherwise
             ' they would keep the previous row's figures.
-            With ReportContext.ActiveDocument.InvoiceDetail
-                ProtectedSelfHolder040.Invoke(Me.txtPrice, Holder045.Invoke(.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(Me.txtDiscount, Holder045.Invoke(.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(Me.txtTotal, Holder045.Invoke(.txtEmptyValue))
+            With ReportContext.ActiveDocument.InvoiceForm
+                ProtectedSelfHolder040.Invoke(Me.txtPrice, Holder045.Invoke(.BlankValue))
+                ProtectedSelfHolder040.Invoke(Me.txtDiscount, Holder045.Invoke(.BlankValue))
+                ProtectedSelfHolder040.Invoke(Me.txtTotal, Holder045.Invoke(.BlankValue))
             End With
 
         End If

@@ -23,37 +23,37 @@ Partial Public Class arReceiptForm6Layer
             frmOwner = InvoiceDetailFormHolder.Form
         Else
             frmOwner = My.Forms.frmInvoiceDetail
-            If frmOwner._chkPrintMoney.Checked Then
+            If frmOwner.chkShowAmount.Checked Then
                 ' CDbl throws on empty or non-numeric text, so the invoice totals must hold
                 ' numbers whenever amounts are shown.
-                txtSubTotal.Text = Format(CDbl(frmOwner._netTotalTextBox.Text), StringTable2.GetString(9062))
-                txtDiscount.Text = Format(CDbl(frmOwner._discountTextBox.Text), StringTable2.GetString(9062))
-                txtSpecialDiscount.Text = Format(CDbl(frmOwner._specialDiscountTextBox.Text), StringTable2.GetString(9062))
+                txtSubTotal.Text = Format(CDbl(frmOwner.txtSubTotal.Text), StringTable2.GetString(9062))
+                txtDiscount.Text = Format(CDbl(frmOwner.txtDISCOUNTAMOUNT.Text), StringTable2.GetString(9062))
+                txtSpecialDiscount.Text = Format(CDbl(frmOwner.txtSpecialDiscount.Text), StringTable2.GetString(9062))
                 ' This overwrites the value set two lines up, so the printed discount is the sum
                 ' of the normal and special discounts.
-                txtDiscount.Text = Format(CDbl(frmOwner._discountTextBox.Text) + CDbl(frmOwner._specialDiscountTextBox.Text), StringTable2.GetString(9062))
-                txtVatAmount.Text = Format(CDbl(frmOwner._vatTextBox.Text), StringTable2.GetString(9062))
-                If frmOwner._taxTypeComboBox.SelectedIndex = ResourceReader.ReadInt32(222940) Then
+                txtDiscount.Text = Format(CDbl(frmOwner.txtDISCOUNTAMOUNT.Text) + CDbl(frmOwner.txtSpecialDiscount.Text), StringTable2.GetString(9062))
+                txtVatAmount.Text = Format(CDbl(frmOwner.lblVATAMOUNT.Text), StringTable2.GetString(9062))
+                If frmOwner.cboVatType.SelectedIndex = ResourceReader.ReadInt32(222940) Then
                     ' This reads back the formatted discount and VAT texts, so it must run after
                     ' they are set and the format must stay parseable by CDbl. For this VAT type,
                     ' VAT is also taken out, e.g. 1070 - 0 - 70 = 1000.
-                    txtAfterDiscount.Text = Format(CDbl(frmOwner._netTotalTextBox.Text) - CDbl(txtDiscount.Text) - CDbl(txtVatAmount.Text), StringTable2.GetString(9062))
+                    txtAfterDiscount.Text = Format(CDbl(frmOwner.txtSubTotal.Text) - CDbl(txtDiscount.Text) - CDbl(txtVatAmount.Text), StringTable2.GetString(9062))
                 Else
-                    txtAfterDiscount.Text = Format(CDbl(frmOwner._netTotalTextBox.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
+                    txtAfterDiscount.Text = Format(CDbl(frmOwner.txtSubTotal.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                 End If
-                txtGrandTotal.Text = Format(CDbl(frmOwner._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                txtGrandTotal.Text = Format(CDbl(frmOwner.txtGRANDTOTAL.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted grand total parsed back to a number, not from
                 ' the invoice field.
                 txtGrandTotalText.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtGrandTotal.Text)))
             Else
                 ' Every amount shows the hidden-amount text, and the words are blanked so the
                 ' total cannot be read from them.
-                txtSubTotal.Text = frmOwner.txtEmptyValue.Text
-                txtDiscount.Text = frmOwner.txtEmptyValue.Text
-                txtSpecialDiscount.Text = frmOwner.txtEmptyValue.Text
-                txtVatAmount.Text = frmOwner.txtEmptyValue.Text
-                txtAfterDiscount.Text = frmOwner.txtEmptyValue.Text
-                txtGrandTotal.Text = frmOwner.txtEmptyValue.Text
+                txtSubTotal.Text = frmOwner.txtHiddenAmount.Text
+                txtDiscount.Text = frmOwner.txtHiddenAmount.Text
+                txtSpecialDiscount.Text = frmOwner.txtHiddenAmount.Text
+                txtVatAmount.Text = frmOwner.txtHiddenAmount.Text
+                txtAfterDiscount.Text = frmOwner.txtHiddenAmount.Text
+                txtGrandTotal.Text = frmOwner.txtHiddenAmount.Text
                 txtGrandTotalText.Text = ""
             End If
             frmOwner = InvoiceDetailFormHolder.Form

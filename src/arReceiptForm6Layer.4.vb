@@ -37,7 +37,7 @@ Partial Public Class arReceiptForm6Layer
 		' txtHeading, txtAddress and txtCaption from its own stored values. A layout change must
 		' therefore be repeated in every branch.
 		If blnCheck Then
-			blnResult = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+			blnResult = BoolConverter.Apply(ReportContext.ActiveDocument.Invoice.chkPrintLogo)
 			If blnResult Then
 				InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
 				Holder009.Apply(picLogo, ResourceReader.ReadInt32(222968) <> 0)
@@ -109,34 +109,34 @@ Partial Public Class arReceiptForm6Layer
 		' strPhone starts empty. If no phone test matches, the address block still ends with an
 		' empty phone part.
 		strPhone = String.Empty
-		' UseLocalLabels chooses between two sets of string-table labels for the phone numbers. In
-		' each set the tests run as: both numbers, then Phone alone, then Mobile alone. Only the
+		' ShowContacts chooses between two sets of string-table labels for the phone numbers. In
+		' each set the tests run as: both numbers, then Phone1 alone, then Phone2 alone. Only the
 		' first match sets strPhone.
-		blnResult = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(223088))
+		blnResult = (If(RecordStore.Product.ShowContacts, 1, 0) = ResourceReader.ReadInt32(223088))
 		If blnResult Then
-			blnCheck = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223092) <> 0) = ResourceReader.ReadInt32(223096), 1, 0) = ResourceReader.ReadInt32(223100)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223104) <> 0) = ResourceReader.ReadInt32(223108), 1, 0) = ResourceReader.ReadInt32(223112))
+			blnCheck = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223092) <> 0) = ResourceReader.ReadInt32(223096), 1, 0) = ResourceReader.ReadInt32(223100)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223104) <> 0) = ResourceReader.ReadInt32(223108), 1, 0) = ResourceReader.ReadInt32(223112))
 			If blnCheck Then
-				strPhone = SharedHolder138.Invoke(StringTable2.GetString(326897), RecordStore.Product.Phone, StringTable2.GetString(326916), RecordStore.Product.Mobile)
+				strPhone = SharedHolder138.Invoke(StringTable2.GetString(326897), RecordStore.Product.Phone1, StringTable2.GetString(326916), RecordStore.Product.Phone2)
 			Else
-				blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223116) <> 0) = ResourceReader.ReadInt32(223120), 1, 0) = ResourceReader.ReadInt32(223124)) And (SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223128) <> 0) = ResourceReader.ReadInt32(223132))
+				blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223116) <> 0) = ResourceReader.ReadInt32(223120), 1, 0) = ResourceReader.ReadInt32(223124)) And (SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223128) <> 0) = ResourceReader.ReadInt32(223132))
 				If blnResult Then
-					strPhone = DayHolder.Invoke(StringTable2.GetString(326897), RecordStore.Product.Phone)
+					strPhone = DayHolder.Invoke(StringTable2.GetString(326897), RecordStore.Product.Phone1)
 				Else
-					blnResult = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223136) <> 0) = ResourceReader.ReadInt32(223140)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223144) <> 0) = ResourceReader.ReadInt32(223148), 1, 0) = ResourceReader.ReadInt32(223152))
-					If blnResult Then strPhone = DayHolder.Invoke(StringTable2.GetString(326933), RecordStore.Product.Mobile)
+					blnResult = (SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223136) <> 0) = ResourceReader.ReadInt32(223140)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223144) <> 0) = ResourceReader.ReadInt32(223148), 1, 0) = ResourceReader.ReadInt32(223152))
+					If blnResult Then strPhone = DayHolder.Invoke(StringTable2.GetString(326933), RecordStore.Product.Phone2)
 				End If
 			End If
 		Else
-			blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223156) <> 0) = ResourceReader.ReadInt32(223160), 1, 0) = ResourceReader.ReadInt32(223164)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223168) <> 0) = ResourceReader.ReadInt32(223172), 1, 0) = ResourceReader.ReadInt32(223176))
+			blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223156) <> 0) = ResourceReader.ReadInt32(223160), 1, 0) = ResourceReader.ReadInt32(223164)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223168) <> 0) = ResourceReader.ReadInt32(223172), 1, 0) = ResourceReader.ReadInt32(223176))
 			If blnResult Then
-				strPhone = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone, StringTable2.GetString(295780), RecordStore.Product.Mobile)
+				strPhone = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone1, StringTable2.GetString(295780), RecordStore.Product.Phone2)
 			Else
-				blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223180) <> 0) = ResourceReader.ReadInt32(223184), 1, 0) = ResourceReader.ReadInt32(223188)) And (SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223192) <> 0) = ResourceReader.ReadInt32(223196))
+				blnResult = (If(SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223180) <> 0) = ResourceReader.ReadInt32(223184), 1, 0) = ResourceReader.ReadInt32(223188)) And (SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223192) <> 0) = ResourceReader.ReadInt32(223196))
 				If blnResult Then
-					strPhone = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone)
+					strPhone = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone1)
 				Else
-					blnResult = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(223200) <> 0) = ResourceReader.ReadInt32(223204)) And (If(SlotHolder106.Invoke(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(223208) <> 0) = ResourceReader.ReadInt32(223212), 1, 0) = ResourceReader.ReadInt32(223216))
-					If blnResult Then strPhone = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Product.Mobile)
+					blnResult = (SlotHolder106.Invoke(RecordStore.Product.Phone1, "", ResourceReader.ReadInt32(223200) <> 0) = ResourceReader.ReadInt32(223204)) And (If(SlotHolder106.Invoke(RecordStore.Product.Phone2, "", ResourceReader.ReadInt32(223208) <> 0) = ResourceReader.ReadInt32(223212), 1, 0) = ResourceReader.ReadInt32(223216))
+					If blnResult Then strPhone = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Product.Phone2)
 				End If
 			End If
 		End If
@@ -158,35 +158,35 @@ Partial Public Class arReceiptForm6Layer
 			End If
 		End If
 
-		blnResult = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(223284))
+		blnResult = (If(RecordStore.Product.ShowContacts, 1, 0) = ResourceReader.ReadInt32(223284))
 		If blnResult Then
-			' City is compared with a string-table value. The result only chooses which
-			' separators go between the address lines; the order Address, Area, City, Country followed by
+			' Address3 is compared with a string-table value. The result only chooses which
+			' separators go between the address lines; the order Address1 to Address4 followed by
 			' strPhone is the same in every layout.
-			blnCheck = (SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(223288) <> 0) = ResourceReader.ReadInt32(223292))
+			blnCheck = (SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.Address3), StringTable2.GetString(109006), ResourceReader.ReadInt32(223288) <> 0) = ResourceReader.ReadInt32(223292))
 			If blnCheck Then
 				strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(223296))
 				strParts(ResourceReader.ReadInt32(223300)) = ""
-				strParts(ResourceReader.ReadInt32(223304)) = RecordStore.Product.Address
+				strParts(ResourceReader.ReadInt32(223304)) = RecordStore.Product.Address1
 				strParts(ResourceReader.ReadInt32(223308)) = StringTable2.GetString(69591)
-				strParts(ResourceReader.ReadInt32(223312)) = SelfHolder042.Invoke(RecordStore.Product.Area)
+				strParts(ResourceReader.ReadInt32(223312)) = SelfHolder042.Invoke(RecordStore.Product.Address2)
 				strParts(ResourceReader.ReadInt32(223316)) = StringTable2.GetString(69588)
-				strParts(ResourceReader.ReadInt32(223320)) = SelfHolder042.Invoke(RecordStore.Product.City)
+				strParts(ResourceReader.ReadInt32(223320)) = SelfHolder042.Invoke(RecordStore.Product.Address3)
 				strParts(ResourceReader.ReadInt32(223324)) = StringTable2.GetString(69588)
-				strParts(ResourceReader.ReadInt32(223328)) = SelfHolder042.Invoke(RecordStore.Product.Country)
+				strParts(ResourceReader.ReadInt32(223328)) = SelfHolder042.Invoke(RecordStore.Product.Address4)
 				strParts(ResourceReader.ReadInt32(223332)) = StringTable2.GetString(130359)
 				strParts(ResourceReader.ReadInt32(223336)) = strPhone
 				ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(strParts))
 			Else
 				strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(223340))
 				strParts(ResourceReader.ReadInt32(223344)) = ""
-				strParts(ResourceReader.ReadInt32(223348)) = SelfHolder042.Invoke(RecordStore.Product.Address)
+				strParts(ResourceReader.ReadInt32(223348)) = SelfHolder042.Invoke(RecordStore.Product.Address1)
 				strParts(ResourceReader.ReadInt32(223352)) = StringTable2.GetString(69574)
-				strParts(ResourceReader.ReadInt32(223356)) = SelfHolder042.Invoke(RecordStore.Product.Area)
+				strParts(ResourceReader.ReadInt32(223356)) = SelfHolder042.Invoke(RecordStore.Product.Address2)
 				strParts(ResourceReader.ReadInt32(223360)) = StringTable2.GetString(69581)
-				strParts(ResourceReader.ReadInt32(223364)) = SelfHolder042.Invoke(RecordStore.Product.City)
+				strParts(ResourceReader.ReadInt32(223364)) = SelfHolder042.Invoke(RecordStore.Product.Address3)
 				strParts(ResourceReader.ReadInt32(223368)) = StringTable2.GetString(69588)
-				strParts(ResourceReader.ReadInt32(223372)) = SelfHolder042.Invoke(RecordStore.Product.Country)
+				strParts(ResourceReader.ReadInt32(223372)) = SelfHolder042.Invoke(RecordStore.Product.Address4)
 				strParts(ResourceReader.ReadInt32(223376)) = StringTable2.GetString(130359)
 				strParts(ResourceReader.ReadInt32(223380)) = strPhone
 				ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(strParts))
@@ -195,13 +195,13 @@ Partial Public Class arReceiptForm6Layer
 			' When contacts are not shown, the same separator goes between all four address lines.
 			strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(223384))
 			strParts(ResourceReader.ReadInt32(223388)) = ""
-			strParts(ResourceReader.ReadInt32(223392)) = RecordStore.Product.Address
+			strParts(ResourceReader.ReadInt32(223392)) = RecordStore.Product.Address1
 			strParts(ResourceReader.ReadInt32(223396)) = StringTable2.GetString(69588)
-			strParts(ResourceReader.ReadInt32(223400)) = SelfHolder042.Invoke(RecordStore.Product.Area)
+			strParts(ResourceReader.ReadInt32(223400)) = SelfHolder042.Invoke(RecordStore.Product.Address2)
 			strParts(ResourceReader.ReadInt32(223404)) = StringTable2.GetString(69588)
-			strParts(ResourceReader.ReadInt32(223408)) = SelfHolder042.Invoke(RecordStore.Product.City)
+			strParts(ResourceReader.ReadInt32(223408)) = SelfHolder042.Invoke(RecordStore.Product.Address3)
 			strParts(ResourceReader.ReadInt32(223412)) = StringTable2.GetString(69588)
-			strParts(ResourceReader.ReadInt32(223416)) = SelfHolder042.Invoke(RecordStore.Product.Country)
+			strParts(ResourceReader.ReadInt32(223416)) = SelfHolder042.Invoke(RecordStore.Product.Address4)
 			strParts(ResourceReader.ReadInt32(223420)) = StringTable2.GetString(130359)
 			strParts(ResourceReader.ReadInt32(223424)) = strPhone
 			ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(strParts))
@@ -213,29 +213,29 @@ Partial Public Class arReceiptForm6Layer
 		' logo branches.
 		ProtectedSelfHolder040.Apply(txtCaptionValue, DayHolder.Invoke("", RecordStore.Product.TaxNumber))
 
-		' Every read below goes through frmInvoice. ReportContext.ActiveDocument.InvoiceDetail must not
+		' Every read below goes through frmInvoice. ReportContext.ActiveDocument.Invoice must not
 		' be Nothing when this section formats, or the first member access throws
 		' NullReferenceException.
-		frmInvoice = ReportContext.ActiveDocument.InvoiceDetail
-		ProtectedSelfHolder040.Apply(txtNumber, SelfHolder042.Invoke(Holder045.Apply(frmInvoice._invoiceIdTextBox)))
-		ProtectedSelfHolder040.Apply(txtParty, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice._customerNameTextBox))))
-		ProtectedSelfHolder040.Apply(txtPartyDetail, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice._addressTextBox))))
+		frmInvoice = ReportContext.ActiveDocument.Invoice
+		ProtectedSelfHolder040.Apply(txtNumber, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtNumber)))
+		ProtectedSelfHolder040.Apply(txtParty, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtParty))))
+		ProtectedSelfHolder040.Apply(txtPartyDetail, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtPartyDetail))))
 		ProtectedSelfHolder040.Apply(txtTotal, DayHolder.Invoke("", Holder045.Apply(frmInvoice._grandTotalTextBox)))
 		' txtPartyAddress is written only when the test on txtParty passes. Otherwise this handler
 		' leaves it untouched.
-		blnResult = SlotHolder078.Invoke(PloverHolder.Apply(frmInvoice._customerNameTextBox), ResourceReader.ReadInt32(223452), ResourceReader.ReadInt32(223456) <> 0)
-		If blnResult Then ProtectedSelfHolder040.Apply(txtPartyAddress, Holder045.Apply(frmInvoice._addressTextBox))
-		ProtectedSelfHolder040.Apply(txtPaymentMode, DayHolder.Invoke("", Holder045.Apply(frmInvoice._payMethodComboBox)))
+		blnResult = SlotHolder078.Invoke(PloverHolder.Apply(frmInvoice.txtParty), ResourceReader.ReadInt32(223452), ResourceReader.ReadInt32(223456) <> 0)
+		If blnResult Then ProtectedSelfHolder040.Apply(txtPartyAddress, Holder045.Apply(frmInvoice.txtAddress))
+		ProtectedSelfHolder040.Apply(txtPaymentMode, DayHolder.Invoke("", Holder045.Apply(frmInvoice.txtMode)))
 		ProtectedSelfHolder040.Apply(txtBankName, DayHolder.Invoke("", Holder045.Apply(frmInvoice._bankComboBox)))
 		ProtectedSelfHolder040.Apply(txtNarration, SelfHolder042.Invoke(Holder045.Apply(frmInvoice._remarkTextBox)))
-		ProtectedSelfHolder040.Apply(txtWords, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtAmountInWords)))
+		ProtectedSelfHolder040.Apply(txtWords, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtWords)))
 		' The entry date passes through several conversions before formatting, while the cheque
 		' date is formatted directly. The two can therefore differ in form for the same day.
-		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(frmInvoice._dateInvoicePicker)))), ResourceReader.ReadInt32(223460))))
+		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(frmInvoice.dtpDate)))), ResourceReader.ReadInt32(223460))))
 		ProtectedSelfHolder040.Apply(txtChequeDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(frmInvoice._datePaidPicker), ResourceReader.ReadInt32(223464))))
 
 		' chkShowDate picks which of two stored flags is passed to Holder009 for txtDate.
-		blnResult = BoolConverter.Apply(frmInvoice._dateInvoiceCheckBox)
+		blnResult = BoolConverter.Apply(frmInvoice.chkShowDate)
 		If blnResult Then
 			Holder009.Apply(txtDate, ResourceReader.ReadInt32(223468) <> 0)
 		Else

@@ -120,10 +120,10 @@ Partial Public Class arReceiptForm6Layer
         ' The margin form comes from the active document. These calls change that shared form's
         ' controls, and the change outlasts this report.
         Dim marginForm As frmSetMargin = ReportContext.ActiveDocument.frmSetMargin
-        Holder029.Invoke(marginForm.Top5Layer1Input, CBool(ResourceReader.ReadInt32(222856)))
-        Holder029.Invoke(marginForm.Top5Layer2Input, CBool(ResourceReader.ReadInt32(222860)))
-        Holder029.Invoke(marginForm.Top6Layer1Input, CBool(ResourceReader.ReadInt32(222864)))
-        Holder029.Invoke(marginForm.Top6Layer2Input, CBool(ResourceReader.ReadInt32(222868)))
+        Holder029.Invoke(marginForm.MarginControl1, CBool(ResourceReader.ReadInt32(222856)))
+        Holder029.Invoke(marginForm.MarginControl2, CBool(ResourceReader.ReadInt32(222860)))
+        Holder029.Invoke(marginForm.MarginControl3, CBool(ResourceReader.ReadInt32(222864)))
+        Holder029.Invoke(marginForm.MarginControl4, CBool(ResourceReader.ReadInt32(222868)))
         'LAYOUT DECLARAIONS-END
     End Sub
 End Class
