@@ -14,38 +14,38 @@ Partial Public Class arReceiptNormal
     ''' </summary>
     Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs) Handles DetailSection.Format
         txtPage.Text = CStr(_currentPage) & StringTable2.GetString(3425)
-        With ReportContext.ActiveDocument.InvoiceDetail
+        With ReportContext.ActiveDocument.frmInvoiceDetail
             If .chkCombineDescription.Checked Then
-                txtDescription.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225368)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225372)).Value))
+                txtDescription.Text = Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225368)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225372)).Value))
             Else
-                txtDescription.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225376)).Value))
+                txtDescription.Text = Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225376)).Value))
             End If
             ' The note is appended only when its cell is non-blank and chkAppendNote is
             ' checked.
-            If Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225380)).Value)) <> "" Then
+            If Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225380)).Value)) <> "" Then
                 If .chkAppendNote.Checked Then
-                    txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225396)).Value))
+                    txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225396)).Value))
                 End If
             End If
             ' The cell must hold a value CDbl can convert.
-            txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225400)).Value), StringTable2.GetString(9062))
-            txtUnit.Text = Trim(CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225404)).Value))
+            txtQuantity.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225400)).Value), StringTable2.GetString(9062))
+            txtUnit.Text = Trim(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225404)).Value))
         End With
-        If ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
-            With ReportContext.ActiveDocument.InvoiceDetail
-                txtRate.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225408)).Value), StringTable2.GetString(9062))
-                If ReportContext.ActiveDocument.InvoiceDetail.rbTaxPercent.Checked Then
-                    txtTaxRate.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225412)).Value), StringTable2.GetString(9062))
+        If ReportContext.ActiveDocument.frmInvoiceDetail.chkShowRates.Checked Then
+            With ReportContext.ActiveDocument.frmInvoiceDetail
+                txtRate.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225408)).Value), StringTable2.GetString(9062))
+                If ReportContext.ActiveDocument.frmInvoiceDetail.rbTaxPercent.Checked Then
+                    txtTaxRate.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225412)).Value), StringTable2.GetString(9062))
                 Else
-                    txtTaxRate.Text = CStr(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225416)).Value & StringTable2.GetString(10647))
+                    txtTaxRate.Text = CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225416)).Value & StringTable2.GetString(10647))
                 End If
-                txtAmount.Text = Format(CDbl(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225420)).Value), StringTable2.GetString(9062))
+                txtAmount.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(225420)).Value), StringTable2.GetString(9062))
             End With
             ' The total adds back the formatted text rather than the raw cell, so it sums the
             ' amounts as printed. Rows are counted only while rates are shown.
             _runningTotal += CDbl(txtAmount.Text)
         Else
-            With ReportContext.ActiveDocument.InvoiceDetail
+            With ReportContext.ActiveDocument.frmInvoiceDetail
                 txtRate.Text = .txtEmptyValue.Text
                 txtTaxRate.Text = .txtEmptyValue.Text
                 txtAmount.Text = .txtEmptyValue.Text
@@ -59,17 +59,17 @@ Partial Public Class arReceiptNormal
     Private Sub FormatHeader(ByVal sender As Object, ByVal e As EventArgs) Handles PageHeaderSection.Format
         ' While txtPage is still empty, the total, words and note stay blank.
         If txtPage.Text = "" Then
-            With ReportContext.ActiveDocument.InvoiceDetail
+            With ReportContext.ActiveDocument.frmInvoiceDetail
                 txtTotal.Text = ""
                 txtAmountInWords.Text = ""
                 txtNote.Text = ""
             End With
         Else
-            With ReportContext.ActiveDocument.InvoiceDetail
-                If ._chkPrintMoney.Checked Then
+            With ReportContext.ActiveDocument.frmInvoiceDetail
+                If .chkShowRates.Checked Then
                     ' The header total is taken from the form's total box, not from
                     ' _runningTotal.
-                    txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                    txtTotal.Text = Format(CDbl(.txtTotal.Text), StringTable2.GetString(9062))
                     ' The words are built from the formatted figure, so they match the printed
                     ' total.
                     txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtTotal.Text)))
@@ -77,8 +77,8 @@ Partial Public Class arReceiptNormal
                     txtTotal.Text = .txtEmptyValue.Text.Trim()
                     txtAmountInWords.Text = ""
                 End If
-                If ._printRemarkCheckBox.Checked Then
-                    txtNote.Text = "" & Trim(._remarkTextBox.Text).Replace(StringTable2.GetString(232), "")
+                If .chkShowNote.Checked Then
+                    txtNote.Text = "" & Trim(.txtNote.Text).Replace(StringTable2.GetString(232), "")
                 Else
                     txtNote.Text = ""
                 End If
@@ -101,8 +101,8 @@ Partial Public Class arReceiptNormal
                 If RecordStore.Product.ShowDate Then
                     ' The date prints only when both the product flag and the form checkbox
                     ' are set.
-                    If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
-                        lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                    If ReportContext.ActiveDocument.frmInvoiceDetail.chkShowDate.Checked Then
+                        lblDate.Text = Format(ReportContext.ActiveDocument.frmInvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
                         lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(225452))
                     End If
                 End If
