@@ -18,7 +18,7 @@ Partial Public Class arReceiptNormal1
     ''' </summary>
     Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _fetchCount += 1
-        If _fetchCount > ReportContext.ActiveDocument.Settings.Items.Count Then
+        If _fetchCount > ReportContext.ActiveDocument.PrintInfo.Items.Count Then
             eArgs.EOF = True
         Else
             eArgs.EOF = False
@@ -50,7 +50,7 @@ Partial Public Class arReceiptNormal1
         ' 0–3 leave the paper kind unchanged.
         g.Orientation = PageOrientation.Portrait
 
-        Select Case CInt(ReportContext.ActiveDocument.Settings.ReportPrintSize)
+        Select Case CInt(ReportContext.ActiveDocument.PrintInfo.ReportPrintSize)
             Case 0
                 g.PaperKind = PaperKind.Custom
             Case 1
@@ -87,7 +87,7 @@ Partial Public Class arReceiptNormal1
         TxtField19.Text = ""
         TxtField20.Text = ""
         ' Trim and UCase turn a Nothing title into an empty header rather than an error.
-        LblHeaderInvoice.Text = UCase(Trim(ReportContext.ActiveDocument.Settings.HeaderTitle))
+        LblHeaderInvoice.Text = UCase(Trim(ReportContext.ActiveDocument.PrintInfo.HeaderTitle))
     End Sub
 
 End Class
