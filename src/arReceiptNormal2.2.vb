@@ -32,7 +32,7 @@ Partial Public Class arReceiptNormal2
         _currentPage = _currentPage + 1
         ' With a limit of 5, fetches 1 to 5 yield rows and the sixth ends the data; a limit of 0
         ' or less yields no rows.
-        If _currentPage > CInt(Support.ReportContext.ActiveDocument.Settings.rsDetailLines) Then
+        If _currentPage > CInt(gARSetup.rsDetailLines) Then
             e.EOF = True
         Else
             e.EOF = False

@@ -15,24 +15,24 @@ Partial Public Class arReceiptNormal2
         If InStr(Common.EnumGroupOfComapny.Warlock.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
             Select Case Common.gObjClass.Company
                 Case 0
-                    txTitle.Text = Support.LocRM.GetString("InvoiceReportTitleMock")
+                    txTitle.Text = gResourcesUI.GetString("InvoiceReportTitleMock")
                 Case 1
-                    txTitle.Text = Support.LocRM.GetString("InvoiceReportTitleElec")
+                    txTitle.Text = gResourcesUI.GetString("InvoiceReportTitleElec")
             End Select
         Else
             Select Case Common.gObjClass.Company
                 Case 0
-                    txTitle.Text = Support.LocRM.GetString("InvoiceReportTitle")
+                    txTitle.Text = gResourcesUI.GetString("InvoiceReportTitle")
                 Case 1
-                    txTitle.Text = Support.LocRM.GetString("InvoiceReportTitleInd")
+                    txTitle.Text = gResourcesUI.GetString("InvoiceReportTitleInd")
             End Select
         End If
 
         Dim compName As String = Common.ObjectToString(Common.gObjClass.GroupEnumCompany)
 
-        ' lblCopy is only changed when the current document is set.
-        If Support.ReportContext.ActiveDocument.Current IsNot Nothing Then
-            If Support.ReportContext.ActiveDocument.Current.IsCopy.Equals(True) Then
+        ' lblCopy is only changed when CurrentActiveReports is set.
+        If CurrentActiveReports IsNot Nothing Then
+            If CurrentActiveReports.IsCopy.Equals(True) Then
                 lblCopy.Visible = True
             Else
                 lblCopy.Visible = False
@@ -40,26 +40,26 @@ Partial Public Class arReceiptNormal2
         End If
         If Common.EnumGroupOfComapny.Warlock.ToString.Contains(compName) Then
             ' The rate is split evenly, so an mTaxRate of 18 shows 9 for SGST and 9 for CGST.
-            lblTax1.Text = Support.LocRM.GetString("InvoicePrintSGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mTaxRate / 2)
-            lblTax2.Text = Support.LocRM.GetString("InvoicePrintCGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mTaxRate / 2)
+            lblTax1.Text = gResourcesInvoice.GetString("InvoicePrintSGST") & Common.ObjectToString(CurrentActiveReports.mTaxRate / 2)
+            lblTax2.Text = gResourcesInvoice.GetString("InvoicePrintCGST") & Common.ObjectToString(CurrentActiveReports.mTaxRate / 2)
         Else
-            lblTax1.Text = Support.LocRM.GetString("InvoicePrintTax1") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mTaxRate)
-            lblTax2.Text = Support.LocRM.GetString("InvoicePrintTax2") & "0"
+            lblTax1.Text = gResourcesInvoice.GetString("InvoicePrintTax1") & Common.ObjectToString(CurrentActiveReports.mTaxRate)
+            lblTax2.Text = gResourcesInvoice.GetString("InvoicePrintTax2") & "0"
         End If
 
 
-        txSupplierName.Text = StrConv(Support.ReportContext.ActiveDocument.Current.mSupplierName, vbProperCase)
-        txSupplierAddressLine1.Text = Support.ReportContext.ActiveDocument.Current.mSupplierAddress1
+        txSupplierName.Text = StrConv(CurrentActiveReports.mSupplierName, vbProperCase)
+        txSupplierAddressLine1.Text = CurrentActiveReports.mSupplierAddress1
         ' CanGrow is only switched on here, never off, so an empty second line keeps the designer
         ' setting.
-        If Support.ReportContext.ActiveDocument.Current.mSupplierAddress2 <> "" Then
+        If CurrentActiveReports.mSupplierAddress2 <> "" Then
             txSupplierAddressLine2.CanGrow = True
         End If
-        txSupplierAddressLine2.Text = Support.ReportContext.ActiveDocument.Current.mSupplierAddress2
-        txSupplierAddressLine3.Text = Support.ReportContext.ActiveDocument.Current.mSupplierCityState & " " & Support.ReportContext.ActiveDocument.Current.mSupplierZip
+        txSupplierAddressLine2.Text = CurrentActiveReports.mSupplierAddress2
+        txSupplierAddressLine3.Text = CurrentActiveReports.mSupplierCityState & " " & CurrentActiveReports.mSupplierZip
 
-        If Common.gObjClass.Company = 0 Then
-            txGSTNo.Text = Support.ReportContext.ActiveDocument.Current.mSupplierGSTNo
+        If gObjClass.Company = 0 Then
+            txGSTNo.Text = CurrentActiveReports.mSupplierGSTNo
         Else
             txGSTNo.Visible = False
         End If
@@ -68,7 +68,7 @@ Partial Public Class arReceiptNormal2
         ' Positions are in inches, the ActiveReports unit.
         lnDetails.X2 = 7.6875
         lnDTD.X2 = 7.6875
-        txFooter.Left = 4.375
+        txFooter.X = 4.375
 
         ' pbMireRo is hidden for every group. Only the Gucci, Vesace and Bally layout moves the
         ' VIN, way bill and bilty fields; other groups go back to SetLeftDefault.
@@ -79,28 +79,28 @@ Partial Public Class arReceiptNormal2
                   Common.EnumGroupOfComapny.Bally
                 pbMireRo.Visible = False
 
-                tbxVINValues.Left = 3.56
-                lblVIN.Left = 2.063
-                lblTitle.Left = 0.688
+                tbxVINValues.X = 3.56
+                lblVIN.X = 2.063
+                lblTitle.X = 0.688
 
-                tbxWayBillNoValue.Left = 3.63
+                tbxWayBillNoValue.X = 3.63
 
-                lblWayBill.Left = 4.31
+                lblWayBill.X = 4.31
 
-                tbxBiltyDate.Left = 4.25
+                tbxBiltyDate.X = 4.25
 
-                lblBiltyDate.Left = 3.313
+                lblBiltyDate.X = 3.313
 
-                tbxBiltyNoValue.Left = 0.813
+                tbxBiltyNoValue.X = 0.813
 
-                lblBiltyNo.Left = 0.125
+                lblBiltyNo.X = 0.125
 
             Case Else
                 pbMireRo.Visible = False
                 SetLeftDefault()
         End Select
 
-        lblRuppeReceipt.Text = Support.LocRM.GetString("RupeesInCurrentCurrency")
+        lblRuppeReceipt.Text = gResourcesUI.GetString("RupeesInCurrentCurrency")
 
         ' Every path below sets lblTax1 and lblTax2 again, so the tax text printed comes from this
         ' block.
@@ -113,31 +113,31 @@ Partial Public Class arReceiptNormal2
 
                 ' Any difference between the two billing states prints a single IGST line at the
                 ' full rate and blanks the second pair of labels.
-                If Not Support.ReportContext.ActiveDocument.Current.mSupplierBillingState.Equals(Support.ReportContext.ActiveDocument.Current.mCustomerBillingState) Then
-                    lblTax1.Text = Support.LocRM.GetString("InvoicePrintIGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax)
-                    lblTax1M.Text = Support.LocRM.GetString("InvoicePrintTax1M") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax)
+                If Not CurrentActiveReports.mSupplierBillingState.Equals(CurrentActiveReports.mCustomerBillingState) Then
+                    lblTax1.Text = gResourcesInvoice.GetString("InvoicePrintIGST") & Common.ObjectToString(CurrentActiveReports.mIGSTtax)
+                    lblTax1M.Text = gResourcesInvoice.GetString("InvoicePrintTax1M") & Common.ObjectToString(CurrentActiveReports.mIGSTtax)
                     lblTax2.Text = ""
                     lblTax2M.Text = ""
                 Else
                     ' Intra-state split: an mIGSTtax of 18 prints 9 on the SGST line and 9 on the
                     ' CGST line.
-                    lblTax1.Text = Support.LocRM.GetString("InvoicePrintSGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax / 2)
-                    lblTax1M.Text = Support.LocRM.GetString("InvoicePrintTax1M1") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax / 2)
-                    lblTax2.Text = Support.LocRM.GetString("InvoicePrintCGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax / 2)
-                    lblTax2M.Text = Support.LocRM.GetString("InvoicePrintTax2M1") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax / 2)
+                    lblTax1.Text = gResourcesInvoice.GetString("InvoicePrintSGST") & Common.ObjectToString(CurrentActiveReports.mIGSTtax / 2)
+                    lblTax1M.Text = gResourcesInvoice.GetString("InvoicePrintTax1M1") & Common.ObjectToString(CurrentActiveReports.mIGSTtax / 2)
+                    lblTax2.Text = gResourcesInvoice.GetString("InvoicePrintCGST") & Common.ObjectToString(CurrentActiveReports.mIGSTtax / 2)
+                    lblTax2M.Text = gResourcesInvoice.GetString("InvoicePrintTax2M1") & Common.ObjectToString(CurrentActiveReports.mIGSTtax / 2)
                 End If
 
             Else
-                If Not Support.ReportContext.ActiveDocument.Current.mSupplierBillingState.Equals(Support.ReportContext.ActiveDocument.Current.mCustomerBillingState) Then
-                    lblTax1.Text = Support.LocRM.GetString("InvoicePrintIGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax)
-                    lblTax1M.Text = Support.LocRM.GetString("InvoicePrintTax1M") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax)
+                If Not CurrentActiveReports.mSupplierBillingState.Equals(CurrentActiveReports.mCustomerBillingState) Then
+                    lblTax1.Text = gResourcesInvoice.GetString("InvoicePrintIGST") & Common.ObjectToString(CurrentActiveReports.mIGSTtax)
+                    lblTax1M.Text = gResourcesInvoice.GetString("InvoicePrintTax1M") & Common.ObjectToString(CurrentActiveReports.mIGSTtax)
                     lblTax2.Text = ""
                     lblTax2M.Text = ""
                 Else
-                    lblTax1.Text = Support.LocRM.GetString("InvoicePrintSGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mSGSTtax)
-                    lblTax1M.Text = Support.LocRM.GetString("InvoicePrintTax1M1") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mSGSTtax)
-                    lblTax2.Text = Support.LocRM.GetString("InvoicePrintCGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mSGSTtax)
-                    lblTax2M.Text = Support.LocRM.GetString("InvoicePrintTax2M1") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mSGSTtax)
+                    lblTax1.Text = gResourcesInvoice.GetString("InvoicePrintSGST") & Common.ObjectToString(CurrentActiveReports.mSGSTtax)
+                    lblTax1M.Text = gResourcesInvoice.GetString("InvoicePrintTax1M1") & Common.ObjectToString(CurrentActiveReports.mSGSTtax)
+                    lblTax2.Text = gResourcesInvoice.GetString("InvoicePrintCGST") & Common.ObjectToString(CurrentActiveReports.mSGSTtax)
+                    lblTax2M.Text = gResourcesInvoice.GetString("InvoicePrintTax2M1") & Common.ObjectToString(CurrentActiveReports.mSGSTtax)
 
                 End If
                 lblTax1.Visible = True
@@ -150,10 +150,10 @@ Partial Public Class arReceiptNormal2
         Else
 
             ' For any company other than 0 the split is applied whatever the billing states are.
-            lblTax1.Text = Support.LocRM.GetString("InvoicePrintSGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax / 2)
-            lblTax1M.Text = Support.LocRM.GetString("InvoicePrintTax1M1") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax / 2)
-            lblTax2.Text = Support.LocRM.GetString("InvoicePrintCGST") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax / 2)
-            lblTax2M.Text = Support.LocRM.GetString("InvoicePrintTax2M1") & Common.ObjectToString(Support.ReportContext.ActiveDocument.Current.mIGSTtax / 2)
+            lblTax1.Text = gResourcesInvoice.GetString("InvoicePrintSGST") & Common.ObjectToString(CurrentActiveReports.mIGSTtax / 2)
+            lblTax1M.Text = gResourcesInvoice.GetString("InvoicePrintTax1M1") & Common.ObjectToString(CurrentActiveReports.mIGSTtax / 2)
+            lblTax2.Text = gResourcesInvoice.GetString("InvoicePrintCGST") & Common.ObjectToString(CurrentActiveReports.mIGSTtax / 2)
+            lblTax2M.Text = gResourcesInvoice.GetString("InvoicePrintTax2M1") & Common.ObjectToString(CurrentActiveReports.mIGSTtax / 2)
 
             lblTax1.Visible = True
             lblTax1M.Visible = True
@@ -166,15 +166,15 @@ Partial Public Class arReceiptNormal2
         ' The type must start with the mixed-payment text, compared without case. And evaluates
         ' both sides, so mPaymode and mPaymentRemark must both be set even when the first test
         ' fails.
-        If Support.ReportContext.ActiveDocument.Current.mPaymentType.ToUpper.IndexOf(Support.LocRM.GetString("MixPayment").ToUpper) = 0 And (Support.ReportContext.ActiveDocument.Current.mPaymode.Count > 0 Or Support.ReportContext.ActiveDocument.Current.mPaymentRemark.Count > 0) Then
+        If CurrentActiveReports.mPaymentType.ToUpper.IndexOf(Common.gResourcesUI.GetString("MixPayment").ToUpper) = 0 And (CurrentActiveReports.mPaymode.Count > 0 Or CurrentActiveReports.mPaymentRemark.Count > 0) Then
             Dim mCashPayment As String = String.Empty
-            mCashPayment = String.Format("{0}{1}{2}{3}", Support.LocRM.GetString("Cash"), ":", Support.LocRM.GetString("Rupees"), Support.ReportContext.ActiveDocument.Current.mCashPayment)
+            mCashPayment = String.Format("{0}{1}{2}{3}", Common.gResourcesUI.GetString("Cash"), ":", Common.gResourcesUI.GetString("Rupees"), CurrentActiveReports.mCashPayment)
             ' Removing the label text leaves only the amount; if nothing is left the cash part is
             ' dropped. A zero amount still converts to "0" and is kept.
-            mCashPayment = IIf(mCashPayment.Replace(Support.LocRM.GetString("Cash") & ":" & Support.LocRM.GetString("Rupees"), "") = "", "", mCashPayment)
+            mCashPayment = IIf(mCashPayment.Replace(Common.gResourcesUI.GetString("Cash") & ":" & Common.gResourcesUI.GetString("Rupees"), "") = "", "", mCashPayment)
             Dim mChequePayment As String = String.Empty
-            mChequePayment = String.Format("{0}{1}{2}", Support.LocRM.GetString("Cheque/DDAmount"), ":", Support.ReportContext.ActiveDocument.Current.mChequePayment)
-            mChequePayment = IIf(mChequePayment.Replace(Support.LocRM.GetString("Cheque/DDAmount") & ":", "") = "", "", mChequePayment)
+            mChequePayment = String.Format("{0}{1}{2}", Common.gResourcesUI.GetString("Cheque/DDAmount"), ":", CurrentActiveReports.mChequePayment)
+            mChequePayment = IIf(mChequePayment.Replace(Common.gResourcesUI.GetString("Cheque/DDAmount") & ":", "") = "", "", mChequePayment)
             ' Both parts give "cash/cheque" plus a line break. When both are empty the result is a
             ' lone line break, which is still put in front of the specification text below.
             If mCashPayment <> String.Empty And mChequePayment <> String.Empty Then
@@ -186,68 +186,68 @@ Partial Public Class arReceiptNormal2
 
 
         Dim lblItemNameStr As String = String.Empty
-        If Support.ReportContext.ActiveDocument.Current.m2ndItemNameAvailable = True And Support.ReportContext.ActiveDocument.Current.mIsItemDescriptionExternalReport = False Then
+        If CurrentActiveReports.m2ndItemNameAvailable = True And CurrentActiveReports.mIsItemDescriptionExternalReport = False Then
             ' Both texts are passed with the cell's font and width so they are laid out for the
             ' space txItemName has.
             lblItemNameStr = CommonUI.GetDoubleLineString(txItemName.Font.Name, txItemName.Font.Size, _
-                                                                        txItemName.Width, _
-                                                                        Support.ReportContext.ActiveDocument.Current.mItemName, _
-                                                                        Support.ReportContext.ActiveDocument.Current.m2ndItemName)
-        ElseIf Support.ReportContext.ActiveDocument.Current.m2ndItemNameAvailable = False And Support.ReportContext.ActiveDocument.Current.mIsItemDescriptionExternalReport = True Then
+                                                                        txItemName.Size.Width, _
+                                                                        CurrentActiveReports.mItemName, _
+                                                                        CurrentActiveReports.m2ndItemName)
+        ElseIf CurrentActiveReports.m2ndItemNameAvailable = False And CurrentActiveReports.mIsItemDescriptionExternalReport = True Then
             lblItemNameStr = CommonUI.GetDoubleLineString(txItemName.Font.Name, txItemName.Font.Size, _
-                                                                        txItemName.Width, _
-                                                                        Support.ReportContext.ActiveDocument.Current.mItemName, _
-                                                                        Support.ReportContext.ActiveDocument.Current.mItemDescriptionExternalReport)
-        ElseIf Support.ReportContext.ActiveDocument.Current.m2ndItemNameAvailable = True And Support.ReportContext.ActiveDocument.Current.mIsItemDescriptionExternalReport = True Then
+                                                                        txItemName.Size.Width, _
+                                                                        CurrentActiveReports.mItemName, _
+                                                                        CurrentActiveReports.mItemDescriptionExternalReport)
+        ElseIf CurrentActiveReports.m2ndItemNameAvailable = True And CurrentActiveReports.mIsItemDescriptionExternalReport = True Then
             ' With both extras present, the second name and the external description share the
             ' second part, joined by ", ".
             lblItemNameStr = CommonUI.GetDoubleLineString(txItemName.Font.Name, txItemName.Font.Size, _
-                                                                        txItemName.Width, _
-                                                                        Support.ReportContext.ActiveDocument.Current.mItemName, _
-                                                                        Support.ReportContext.ActiveDocument.Current.m2ndItemName & ", " & Support.ReportContext.ActiveDocument.Current.mItemDescriptionExternalReport)
+                                                                        txItemName.Size.Width, _
+                                                                        CurrentActiveReports.mItemName, _
+                                                                        CurrentActiveReports.m2ndItemName & ", " & CurrentActiveReports.mItemDescriptionExternalReport)
         Else
-            lblItemNameStr = Support.ReportContext.ActiveDocument.Current.mItemName
+            lblItemNameStr = CurrentActiveReports.mItemName
         End If
 
         ' Exact enum comparison here, unlike the substring tests elsewhere. A payment term other
         ' than 0 or 1 leaves the label as it was.
         If Common.gObjClass.GroupEnumCompany = Common.EnumGroupOfComapny.Warlock Then
-            Select Case Support.ReportContext.ActiveDocument.Current.mPaymentTerm
+            Select Case CurrentActiveReports.mPaymentTerm
                 Case 0
-                    lblPaymentTerm.Text = Support.LocRM.GetString("Cash")
+                    lblPaymentTerm.Text = Common.gResourcesUI.GetString("Cash")
                 Case 1
-                    lblPaymentTerm.Text = Support.LocRM.GetString("Credit")
+                    lblPaymentTerm.Text = Common.gResourcesUI.GetString("Credit")
             End Select
         Else
             ' Matched without case against the resource text; any other mode leaves the label as
             ' it was.
-            Select Case Support.ReportContext.ActiveDocument.Current.mPaymentMode.ToUpper
-                Case Support.LocRM.GetString("Cash").ToUpper
-                    lblPaymentTerm.Text = Support.LocRM.GetString("Cash")
-                Case Support.LocRM.GetString("Credit").ToUpper
-                    lblPaymentTerm.Text = Support.LocRM.GetString("Credit")
+            Select Case CurrentActiveReports.mPaymentMode.ToUpper
+                Case gResourcesUI.GetString("Cash").ToUpper
+                    lblPaymentTerm.Text = Common.gResourcesUI.GetString("Cash")
+                Case gResourcesUI.GetString("Credit").ToUpper
+                    lblPaymentTerm.Text = Common.gResourcesUI.GetString("Credit")
 
             End Select
         End If
 
 
-        If Support.ReportContext.ActiveDocument.Current.mPONumber <> "" Then
-            tbxPONo.Text = Support.ReportContext.ActiveDocument.Current.mPONumber
+        If CurrentActiveReports.mPONumber <> "" Then
+            tbxPONo.Text = CurrentActiveReports.mPONumber
         Else
             tbxPONo.Text = ""
         End If
 
         ' Only name and size carry over; this Font constructor gives a regular style.
-        tbxCustomerName.Font = New Font(tbxCustomerName.Font.Name, Support.ReportContext.ActiveDocument.Current.mFontSizeCustomerName)
+        tbxCustomerName.Font = New Font(tbxCustomerName.Font.Name, CurrentActiveReports.mFontSizeCustomerName)
 
 
-        tbxCustomerName.Text = StrConv(Support.ReportContext.ActiveDocument.Current.mCustomerName, vbProperCase)
+        tbxCustomerName.Text = StrConv(CurrentActiveReports.mCustomerName, vbProperCase)
         Dim address1Arr As String()
         ' Only an address with exactly one comma is reformatted: "12 MAIN ROAD,NEAR PARK" prints
         ' as "12 Main Road,NEAR PARK". With no comma or several, it prints unchanged.
-        address1Arr = Support.ReportContext.ActiveDocument.Current.mCustomerAddress1.Split(",")
+        address1Arr = CurrentActiveReports.mCustomerAddress1.Split(",")
         If address1Arr.Length <> 2 Then
-            txCustomerAddressLine1.Text = Support.ReportContext.ActiveDocument.Current.mCustomerAddress1
+            txCustomerAddressLine1.Text = CurrentActiveReports.mCustomerAddress1
         Else
             txCustomerAddressLine1.Text = ""
             txCustomerAddressLine1.Text = StrConv(address1Arr(0).ToString, vbProperCase) & "," & address1Arr(1).ToString
@@ -255,21 +255,21 @@ Partial Public Class arReceiptNormal2
 
         ' The whole line is proper-cased, so each word starts upper-case and the rest of it turns
         ' lower-case.
-        txCustomerAddressLine2.Text = StrConv(Support.ReportContext.ActiveDocument.Current.mCustomerAddress2 _
-                                              & Support.ReportContext.ActiveDocument.Current.mCustomerCity & " " _
-                                               & Support.ReportContext.ActiveDocument.Current.mCustomerState & " " _
-                                                & Support.ReportContext.ActiveDocument.Current.mCustomerPinCode, vbProperCase)
+        txCustomerAddressLine2.Text = StrConv(CurrentActiveReports.mCustomerAddress2 _
+                                              & CurrentActiveReports.mCustomerCity & " " _
+                                               & CurrentActiveReports.mCustomerState & " " _
+                                                & CurrentActiveReports.mCustomerPinCode, vbProperCase)
 
 
-        txNumber.Text = Support.ReportContext.ActiveDocument.Current.mReceiptNumber
-        txDate.Text = Common.DateTimetoString(Support.ReportContext.ActiveDocument.Current.mBillDate)
-        txAmount.Text = Common.DecimalToString(Support.ReportContext.ActiveDocument.Current.mNetAmount)
+        txNumber.Text = CurrentActiveReports.mReceiptNumber
+        txDate.Text = Common.DateTimetoString(CurrentActiveReports.mBillDate)
+        txAmount.Text = Common.DecimalToString(CurrentActiveReports.mNetAmount)
         ' Customer and supplier GST numbers print only for Company 0 in the Torlenex and Callevan
         ' groups; everywhere else this hides txGSTNo again even if it was filled above.
-        If Common.gObjClass.Company = 0 Then
+        If gObjClass.Company = 0 Then
             If Common.gObjClass.GroupEnumCompany = Common.EnumGroupOfComapny.Torlenex Or Common.gObjClass.GroupEnumCompany = Common.EnumGroupOfComapny.Callevan Then
-                tbxCustomerGSTNo.Text = Support.ReportContext.ActiveDocument.Current.mCustomerGSTNo
-                txGSTNo.Text = Support.ReportContext.ActiveDocument.Current.mSupplierGSTNo
+                tbxCustomerGSTNo.Text = CurrentActiveReports.mCustomerGSTNo
+                txGSTNo.Text = CurrentActiveReports.mSupplierGSTNo
             Else
                 lblcustomerGstNo.Visible = False
                 tbxCustomerGSTNo.Visible = False
@@ -289,64 +289,64 @@ Partial Public Class arReceiptNormal2
 
         ' Clearing first keeps rows from an earlier formatting pass out of the table.
         tblInvoiceDetails.Rows.Clear()
-        invoiceRow = Support.ReportContext.ActiveDocument.Current.mInvoiceEntrysData
+        invoiceRow = CurrentActiveReports.mInvoiceEntrysData
 
         ' The loop runs from 0 to the configured count inclusive, so a count of 2 adds three rows
         ' (0, 1, 2). Each field is written only on the pass whose index equals its configured row
         ' number, so a row number above the count never prints.
-        If Support.LocRM.GetString("InvoiceDetailsDataColumnLineCountAddition") > 0 Then
-            For lintRowCount As Integer = 0 To cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnLineCountAddition"))
+        If cResources.GetString("InvoiceDetailsDataColumnLineCountAddition") > 0 Then
+            For lintRowCount As Integer = 0 To cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnLineCountAddition"))
                 tblInvoiceDetails.Rows.Add()
 
-                If (cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnSrNoAdditionRowNo")) = lintRowCount) Then
+                If (cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnSrNoAdditionRowNo")) = lintRowCount) Then
 
                     ' Sr. No is always written to row 0; its configured row number only chooses
                     ' the pass on which that happens. Like every field here it reads
                     ' invoiceRow(0), so the table needs at least one entry.
-                    tblInvoiceDetails(0, cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnSrNoAdditionColumnNo"))).Value = invoiceRow(0).InvoiceSrNo.ToString 'Sr. No
+                    tblInvoiceDetails(0, cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnSrNoAdditionColumnNo"))).Value = invoiceRow(0).InvoiceSrNo.ToString 'Sr. No
 
                 End If
 
-                If (cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnItemNameAdditionRowNo")) = lintRowCount) Then
+                If (cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnItemNameAdditionRowNo")) = lintRowCount) Then
 
-                    tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnItemNameAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnItemNameAdditionColumnNo"))).Value = lblItemNameStr 'Item Name
+                    tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnItemNameAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnItemNameAdditionColumnNo"))).Value = lblItemNameStr 'Item Name
 
                 End If
 
-                If (cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnHSNCodeAdditionRowNo")) = lintRowCount) Then
+                If (cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnHSNCodeAdditionRowNo")) = lintRowCount) Then
 
                     ' The HSN number comes from the customer when misHSNnoInCustomer is set,
                     ' otherwise from the item.
-                    tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnHSNCodeAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnHSNCodeAdditionColumnNo"))).Value = If(Support.ReportContext.ActiveDocument.Current.misHSNnoInCustomer = True, Support.ReportContext.ActiveDocument.Current.mHSNNo, Support.ReportContext.ActiveDocument.Current.mHSNNoItem) ' HSNNo Code
+                    tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnHSNCodeAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnHSNCodeAdditionColumnNo"))).Value = If(CurrentActiveReports.misHSNnoInCustomer = True, CurrentActiveReports.mHSNNo, CurrentActiveReports.mHSNNoItem) ' HSNNo Code
 
                 End If
 
-                If (cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnQtyAdditionRowNo")) = lintRowCount) Then
+                If (cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnQtyAdditionRowNo")) = lintRowCount) Then
 
-                    tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnQtyAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnQtyAdditionColumnNo"))).Value = Common.DecimalToQtyString(invoiceRow(0).InvoiceQuantity) 'Quantity
+                    tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnQtyAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnQtyAdditionColumnNo"))).Value = Common.DecimalToQtyString(invoiceRow(0).InvoiceQuantity) 'Quantity
                 End If
 
-                If (cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnRateAdditionRowNo")) = lintRowCount) Then
-                    tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnRateAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnRateAdditionColumnNo"))).Value = Common.DecimalToRateString(invoiceRow(0).InvoiceItemRate) 'Rate
+                If (cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnRateAdditionRowNo")) = lintRowCount) Then
+                    tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnRateAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnRateAdditionColumnNo"))).Value = Common.DecimalToRateString(invoiceRow(0).InvoiceItemRate) 'Rate
                 End If
 
-                If (cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")) = lintRowCount) Then
-                    If Support.ReportContext.ActiveDocument.Current.mItemSpecType = cLetterGOP.ItemSpecColumn.PunchingDimentions Then
+                If (cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")) = lintRowCount) Then
+                    If CurrentActiveReports.mItemSpecType = cLetterGOP.ItemSpecColumn.PunchingDimentions Then
 
-                        If Support.ReportContext.ActiveDocument.Current.mIsPunchingDimentionsAvailable = True Then
+                        If CurrentActiveReports.mIsPunchingDimentionsAvailable = True Then
                             ' mPaymentDetails goes first, so its trailing line break pushes the
                             ' specification onto the next line.
-                            tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionColumnNo"))).Value = mPaymentDetails & Support.ReportContext.ActiveDocument.Current.mPunchingDimentions ' specification
+                            tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionColumnNo"))).Value = mPaymentDetails & CurrentActiveReports.mPunchingDimentions ' specification
                         Else
-                            tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionColumnNo"))).Value = mPaymentDetails
+                            tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionColumnNo"))).Value = mPaymentDetails
                         End If
 
                     Else
 
-                        If Support.ReportContext.ActiveDocument.Current.mIsPaperSizeAvailable = True Then
-                            tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionColumnNo"))).Value = mPaymentDetails & Support.ReportContext.ActiveDocument.Current.mPaperSize ' specification
+                        If CurrentActiveReports.mIsPaperSizeAvailable = True Then
+                            tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionColumnNo"))).Value = mPaymentDetails & CurrentActiveReports.mPaperSize ' specification
                         Else
-                            tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnReelDetailsAdditionColumnNo"))).Value = mPaymentDetails
+                            tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnReelDetailsAdditionColumnNo"))).Value = mPaymentDetails
                         End If
 
                     End If
@@ -354,9 +354,9 @@ Partial Public Class arReceiptNormal2
                 End If
 
 
-                If (cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnAmountAdditionRowNo")) = lintRowCount) Then
+                If (cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnAmountAdditionRowNo")) = lintRowCount) Then
 
-                    tblInvoiceDetails(cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnAmountAdditionRowNo")), cFun.CInt(Support.LocRM.GetString("InvoiceDetailsDataColumnAmountAdditionColumnNo"))).Value = Common.DecimalToString(invoiceRow(0).InvoiceItemAmount) 'amount
+                    tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnAmountAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnAmountAdditionColumnNo"))).Value = Common.DecimalToString(invoiceRow(0).InvoiceItemAmount) 'amount
                 End If
 
 
@@ -368,29 +368,29 @@ Partial Public Class arReceiptNormal2
         ' needs at least four cells.
         tblInvoiceDetails.Rows(0).Cells(3).Style.Alignment = DataDynamics.ActiveReports.Document.Alignment.Far
 
-        txTotalAmount.Text = Common.DecimalToString(Support.ReportContext.ActiveDocument.Current.mTotalAmount)
+        txTotalAmount.Text = Common.DecimalToString(CurrentActiveReports.mTotalAmount)
 
 
-        txAmtInWords.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(Support.ReportContext.ActiveDocument.Current.mInWord)))
+        txAmtInWords.Text = CommonUI.AmountInWords(CurrentActiveReports.mInWord)
 
         ' This compares the whole string, unlike the prefix test used for mPaymentDetails, so a
         ' type that only starts with the mixed-payment text skips this block.
-        Select Case Support.ReportContext.ActiveDocument.Current.mPaymentType
-            Case Support.LocRM.GetString("MixPayment")
+        Select Case CurrentActiveReports.mPaymentType
+            Case Common.gResourcesUI.GetString("MixPayment")
 
                 Select Case Common.gObjClass.GroupEnumCompany
                     Case Common.EnumGroupOfComapny.Torlenex, _
                          Common.EnumGroupOfComapny.Lannono, _
                          Common.EnumGroupOfComapny.Gemini, _
                          Common.EnumGroupOfComapny.Teltalor
-                        If Support.ReportContext.ActiveDocument.Current.mPaymode.Count > 0 Then
+                        If CurrentActiveReports.mPaymode.Count > 0 Then
                             ' A setting of 0 turns this listing on; any other value leaves the
                             ' mix-payment labels as they are.
-                            If (Support.LocRM.GetString("InvoiceMixPaymentEnable") = 0) Then
-                                lblMixCash.Text = Support.LocRM.GetString("Cash") & ":" & Support.LocRM.GetString("Rupees")
+                            If (cResources.GetString("InvoiceMixPaymentEnable") = 0) Then
+                                lblMixCash.Text = gResourcesInvoice.GetString("Cash") & ":" & gResourcesUI.GetString("Rupees")
 
-                                Dim strPaymentList As List(Of String) = Support.ReportContext.ActiveDocument.Current.mPaymentRemark
-                                Dim strPaymentAmountList As List(Of String) = Support.ReportContext.ActiveDocument.Current.mChequeAmount
+                                Dim strPaymentList As List(Of String) = CurrentActiveReports.mPaymentRemark
+                                Dim strPaymentAmountList As List(Of String) = CurrentActiveReports.mChequeAmount
 
                                 Dim strPaymentAmount As String = String.Empty
                                 Dim strPaymentString As String = String.Empty
@@ -416,27 +416,27 @@ Partial Public Class arReceiptNormal2
                                     End If
 
                                 Next
-                                tbxCashPayment.Text = Support.LocRM.GetString("Cash") & ":" & Support.LocRM.GetString("Rupees") & Common.DecimalToString(Support.ReportContext.ActiveDocument.Current.mCashPayment) & vbNewLine
+                                tbxCashPayment.Text = gResourcesInvoice.GetString("Cash") & ":" & gResourcesUI.GetString("Rupees") & Common.DecimalToString(CurrentActiveReports.mCashPayment) & vbNewLine
 
-                                lblMixCheque.Text = Support.LocRM.GetString("Cheque/DDAmount") & ":"
+                                lblMixCheque.Text = gResourcesInvoice.GetString("Cheque/DDAmount") & ":"
 
                                 tbxAmount.Text = strPaymentAmount.ToString()
 
                                 tbxcheque.Text = strPaymentString.ToString()
 
-                                lblRuppeReceipt.Text = Support.LocRM.GetString("RupeesInCurrentCurrency")
+                                lblRuppeReceipt.Text = gResourcesUI.GetString("RupeesInCurrentCurrency")
 
                             End If
                         Else
                             tbxAmount.Text = ""
                         End If
                     Case Else
-                        If Support.ReportContext.ActiveDocument.Current.mPaymode.Count > 0 Then
-                            If (Support.LocRM.GetString("InvoiceMixPaymentEnable") = 0) Then
-                                lblMixCash.Text = Support.LocRM.GetString("Cash") & ":" & Support.LocRM.GetString("Rupees")
+                        If CurrentActiveReports.mPaymode.Count > 0 Then
+                            If (cResources.GetString("InvoiceMixPaymentEnable") = 0) Then
+                                lblMixCash.Text = gResourcesInvoice.GetString("Cash") & ":" & gResourcesUI.GetString("Rupees")
 
-                                Dim strPaymentList As List(Of String) = Support.ReportContext.ActiveDocument.Current.mPaymentRemark
-                                Dim strPaymentAmountList As List(Of String) = Support.ReportContext.ActiveDocument.Current.mChequeAmount
+                                Dim strPaymentList As List(Of String) = CurrentActiveReports.mPaymentRemark
+                                Dim strPaymentAmountList As List(Of String) = CurrentActiveReports.mChequeAmount
 
                                 Dim strPaymentAmount As String = String.Empty
                                 Dim strPaymentString As String = String.Empty
@@ -456,15 +456,15 @@ Partial Public Class arReceiptNormal2
                                     End If
 
                                 Next
-                                tbxCashPayment.Text = Support.LocRM.GetString("Cash") & ":" & Support.LocRM.GetString("Rupees") & Common.DecimalToString(Support.ReportContext.ActiveDocument.Current.mCashPayment) & vbNewLine
+                                tbxCashPayment.Text = gResourcesInvoice.GetString("Cash") & ":" & gResourcesUI.GetString("Rupees") & Common.DecimalToString(CurrentActiveReports.mCashPayment) & vbNewLine
 
-                                lblMixCheque.Text = Support.LocRM.GetString("Cheque/DDAmount") & ":"
+                                lblMixCheque.Text = gResourcesInvoice.GetString("Cheque/DDAmount") & ":"
 
                                 tbxAmount.Text = strPaymentAmount.ToString()
 
                                 tbxcheque.Text = strPaymentString.ToString()
 
-                                lblRuppeReceipt.Text = Support.LocRM.GetString("RupeesInCurrentCurrency")
+                                lblRuppeReceipt.Text = gResourcesUI.GetString("RupeesInCurrentCurrency")
 
                             End If
                         Else
@@ -477,13 +477,13 @@ Partial Public Class arReceiptNormal2
         ' Only for groups whose name appears inside OPG. In cash mode the cash amount is shown in
         ' words; in any other mode the cash labels are hidden.
         If InStr(Common.EnumGroupOfComapny.OPG.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
-            lblCash.Text = Support.LocRM.GetString("PayCurrency") + ":"
-            Select Case Support.ReportContext.ActiveDocument.Current.mPaymentMode.ToUpper
-                Case Support.LocRM.GetString("Cash").ToUpper
+            lblCash.Text = Common.gResourcesUI.GetString("PayCurrency") + ":"
+            Select Case CurrentActiveReports.mPaymentMode.ToUpper
+                Case Common.gResourcesUI.GetString("Cash").ToUpper
                     lblCashPayment.Visible = True
                     lblCash.Visible = True
-                    lblCashPayment.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(Support.ReportContext.ActiveDocument.Current.mCashPayment)))
-                Case Support.LocRM.GetString("Credit").ToUpper
+                    lblCashPayment.Text = CommonUI.AmountInWords(CurrentActiveReports.mCashPayment)
+                Case Common.gResourcesUI.GetString("Credit").ToUpper
                     lblCashPayment.Visible = False
                     lblCash.Visible = False
 
@@ -505,9 +505,9 @@ Partial Public Class arReceiptNormal2
 
         ' Each cheque is paired by index with mChequeAmount, mChequeDate, mBankName and
         ' mChequeBranch, which all need at least as many entries as mChequeNo.
-        If (Support.ReportContext.ActiveDocument.Current.mChequeNo.Count > 0) Then
+        If (CurrentActiveReports.mChequeNo.Count > 0) Then
 
-            Dim strChequeNoList As List(Of String) = Support.ReportContext.ActiveDocument.Current.mChequeNo
+            Dim strChequeNoList As List(Of String) = CurrentActiveReports.mChequeNo
 
             Dim strChequeNumber As String = String.Empty
 
@@ -526,7 +526,7 @@ Partial Public Class arReceiptNormal2
             ' This runs after the group block above, so cheques are listed even for groups where
             ' that block hid lblChequeno.
             lblChequeno.Visible = True
-            Dim strAmountList As List(Of String) = Support.ReportContext.ActiveDocument.Current.mChequeAmount
+            Dim strAmountList As List(Of String) = CurrentActiveReports.mChequeAmount
             Dim stActualAmount As String = String.Empty
             Dim stCheque As String = String.Empty
             Dim stDate As String = String.Empty
@@ -535,9 +535,9 @@ Partial Public Class arReceiptNormal2
             For strIndex As Integer = 0 To strChequeNoList.Count - 1
                 stActualAmount = strAmountList.Item(strIndex)
                 stCheque = strChequeNoList.Item(strIndex)
-                stDate = Support.ReportContext.ActiveDocument.Current.mChequeDate.Item(strIndex)
-                stBank = Support.ReportContext.ActiveDocument.Current.mBankName.Item(strIndex)
-                stBranch = Support.ReportContext.ActiveDocument.Current.mChequeBranch.Item(strIndex)
+                stDate = CurrentActiveReports.mChequeDate.Item(strIndex)
+                stBank = CurrentActiveReports.mBankName.Item(strIndex)
+                stBranch = CurrentActiveReports.mChequeBranch.Item(strIndex)
 
                 ' New lines go after whatever text the label already holds; each reads as "amount
                 ' (number,date,bank,branch)".
@@ -559,10 +559,10 @@ Partial Public Class arReceiptNormal2
 
         ' This compares against the literal text "Credit", not the resource string used above, so
         ' the mode must read Credit in any case.
-        If Support.ReportContext.ActiveDocument.Current.mPaymentMode.ToUpper = ("Credit").ToUpper Then
+        If CurrentActiveReports.mPaymentMode.ToUpper = ("Credit").ToUpper Then
             lblCreditInclusive.Visible = True
             ' The net amount is rounded by the invoice-amount rule before it is written in words.
-            lblCreditInclusive.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(Common.RoundOffDecimalNumbers(Support.ReportContext.ActiveDocument.Current.mNetAmount, Common.cOprTypeEnum.InvoiceAmount))))
+            lblCreditInclusive.Text = CommonUI.AmountInWords(Common.RoundOffDecimalNumbers(CurrentActiveReports.mNetAmount, Common.cOprTypeEnum.InvoiceAmount))
 
         Else
             lblCreditInclusive.Visible = False
@@ -580,10 +580,10 @@ Partial Public Class arReceiptNormal2
         txComapnyname.Top = 6.75 + (2 * (0.1875))
 
         ' 5.0 + 15 / 100 = 5.15 inches.
-        txAddInfo.Left = 5.0 + 15 / 100
-        txNumber.Left = 5.0 + 15 / 100
-        txAmount.Left = 5.0 + 15 / 100
-        txDate.Left = 5.0 + 15 / 100
+        txAddInfo.X = 5.0 + 15 / 100
+        txNumber.X = 5.0 + 15 / 100
+        txAmount.X = 5.0 + 15 / 100
+        txDate.X = 5.0 + 15 / 100
 
         txText.Top = lnFooter.Y1 + (0.08 * 3)
         txComapnyname.Top = lnFooter.Y1 + (0.08 * 3)
@@ -597,8 +597,8 @@ Partial Public Class arReceiptNormal2
 
         txInWordLine1.Text = CommonUI.TextChunks(txInWordLine1.Font.Name,
                                                  Common.CommonConvertByResource(txInWordLine1.Font.Size),
-                                                 Common.CommonConvertByResource(txInWordLine1.Width),
-                                                 Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(Support.ReportContext.ActiveDocument.Current.mInWord))),
+                                                 Common.CommonConvertByResource(txInWordLine1.Size.Width),
+                                                 CommonUI.AmountInWords(CurrentActiveReports.mInWord),
                                                  24 * 2,
                                                  40 * 2,
                                                  False)
