@@ -23,45 +23,45 @@ Partial Public Class arReceiptNormal3
         txtSN.Text = _detailCount & StringTable2.GetString(3425)
 
         With frmInvoiceDetail
-            If ._showIdCheckBox.Checked Then
-                txtItem.Text = Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233664)).Value) & StringTable2.GetString(69588) & Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233668)).Value)
+            If .chkShowCode.Checked Then
+                txtItem.Text = Trim(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233664)).Value) & StringTable2.GetString(69588) & Trim(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233668)).Value)
             Else
-                txtItem.Text = Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233672)).Value)
+                txtItem.Text = Trim(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233672)).Value)
             End If
 
             ' The separator and note are added only when this cell is non-blank, so lines
             ' without one get no trailing separator.
-            If Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233676)).Value) <> "" Then
-                If ._chkPrintDescription.Checked Then
-                    txtItem.Text = txtItem.Text & StringTable2.GetString(130359) & Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233692)).Value)
+            If Trim(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233676)).Value) <> "" Then
+                If .chkShowDescription.Checked Then
+                    txtItem.Text = txtItem.Text & StringTable2.GetString(130359) & Trim(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233692)).Value)
                 End If
             End If
 
             ' Val gives 0 for blank or non-numeric cells, so these print as zero instead of
             ' failing.
-            txtQuantity.Text = Format(Val(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233696)).Value), StringTable2.GetString(9062))
-            txtUnit.Text = Trim(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233700)).Value)
+            txtQuantity.Text = Format(Val(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233696)).Value), StringTable2.GetString(9062))
+            txtUnit.Text = Trim(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233700)).Value)
         End With
 
-        If frmInvoiceDetail._chkPrintMoney.Checked Then
+        If frmInvoiceDetail.chkShowRates.Checked Then
             With frmInvoiceDetail
-                txtRate.Text = Format(Val(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233704)).Value), StringTable2.GetString(9062))
-                If frmInvoiceDetail._discountBahtRadio.Checked Then
-                    txtDiscount.Text = Format(Val(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233708)).Value), StringTable2.GetString(9062))
+                txtRate.Text = Format(Val(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233704)).Value), StringTable2.GetString(9062))
+                If frmInvoiceDetail.optDiscountAmount.Checked Then
+                    txtDiscount.Text = Format(Val(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233708)).Value), StringTable2.GetString(9062))
                 Else
                     ' A percentage discount is printed as stored, unformatted, with a suffix.
-                    txtDiscount.Text = ._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233712)).Value & StringTable2.GetString(10647)
+                    txtDiscount.Text = .dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233712)).Value & StringTable2.GetString(10647)
                 End If
-                txtAmount.Text = Format(Val(._dataGridView.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233716)).Value), StringTable2.GetString(9062))
+                txtAmount.Text = Format(Val(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(233716)).Value), StringTable2.GetString(9062))
             End With
             ' The total is parsed back from the formatted amount text and grows only while
             ' rates are shown.
             _runningTotal += CDbl(txtAmount.Text)
         Else
             With frmInvoiceDetail
-                txtRate.Text = .txtEmptyValue.Text
-                txtDiscount.Text = .txtEmptyValue.Text
-                txtAmount.Text = .txtEmptyValue.Text
+                txtRate.Text = .lblNotApplicable.Text
+                txtDiscount.Text = .lblNotApplicable.Text
+                txtAmount.Text = .lblNotApplicable.Text
             End With
         End If
 

@@ -31,18 +31,18 @@ Partial Public Class arReceiptNormal3
 
             Dim oFrm As frmInvoiceDetail = My.Forms.frmInvoiceDetail
 
-            If oFrm._chkPrintMoney.Checked Then
+            If oFrm.chkShowAmounts.Checked Then
 
                 ' CDbl throws if the form's field is empty or not numeric.
-                Me.txtTotalAmount.Text = Format(CDbl(oFrm._grandTotalTextBox.Text), StringTable2.GetString(9062))
-                Me.txtDiscount.Text = Format(CDbl(oFrm._discountTextBox.Text), StringTable2.GetString(9062))
-                Me.txtDeposit.Text = Format(CDbl(oFrm._signMoneyTextBox.Text), StringTable2.GetString(9062))
+                Me.txtTotalAmount.Text = Format(CDbl(oFrm.txtTotalAmount.Text), StringTable2.GetString(9062))
+                Me.txtDiscount.Text = Format(CDbl(oFrm.txtDiscount.Text), StringTable2.GetString(9062))
+                Me.txtDeposit.Text = Format(CDbl(oFrm.txtDeposit.Text), StringTable2.GetString(9062))
                 Me.txtInsurance.Text = Format(CDbl(oFrm.txtInsurance.Text), StringTable2.GetString(9062))
 
                 If oFrm.cboBalanceMode.SelectedIndex = ResourceReader.ReadInt32(233732) Then
-                    Me.txtBalance.Text = Format(CDbl(oFrm._grandTotalTextBox.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtDeposit.Text) - CDbl(Me.txtInsurance.Text), StringTable2.GetString(9062))
+                    Me.txtBalance.Text = Format(CDbl(oFrm.txtTotalAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtDeposit.Text) - CDbl(Me.txtInsurance.Text), StringTable2.GetString(9062))
                 Else
-                    Me.txtBalance.Text = Format(CDbl(oFrm._grandTotalTextBox.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtDeposit.Text), StringTable2.GetString(9062))
+                    Me.txtBalance.Text = Format(CDbl(oFrm.txtTotalAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtDeposit.Text), StringTable2.GetString(9062))
                 End If
 
                 Me.txtAmountPaid.Text = Format(CDbl(oFrm._signMoneyTextBox.Text), StringTable2.GetString(9062))
@@ -54,27 +54,27 @@ Partial Public Class arReceiptNormal3
 
                 ' With amounts hidden, every amount field shows the form's placeholder text and no
                 ' words are printed.
-                Me.txtTotalAmount.Text = oFrm.txtEmptyValue.Text
-                Me.txtDiscount.Text = oFrm.txtEmptyValue.Text
-                Me.txtDeposit.Text = oFrm.txtEmptyValue.Text
-                Me.txtInsurance.Text = oFrm.txtEmptyValue.Text
-                Me.txtBalance.Text = oFrm.txtEmptyValue.Text
-                Me.txtAmountPaid.Text = oFrm.txtEmptyValue.Text
+                Me.txtTotalAmount.Text = oFrm.txtAmountPlaceholder.Text
+                Me.txtDiscount.Text = oFrm.txtAmountPlaceholder.Text
+                Me.txtDeposit.Text = oFrm.txtAmountPlaceholder.Text
+                Me.txtInsurance.Text = oFrm.txtAmountPlaceholder.Text
+                Me.txtBalance.Text = oFrm.txtAmountPlaceholder.Text
+                Me.txtAmountPaid.Text = oFrm.txtAmountPlaceholder.Text
                 Me.txtAmountInWords.Text = ""
 
             End If
 
-            If oFrm._printRemarkCheckBox.Checked Then
-                Me.txtRemarks.Text = "" & (oFrm._remarkTextBox.Text & StringTable2.GetString(232) & "").Trim()
+            If oFrm.chkShowRemarks.Checked Then
+                Me.txtRemarks.Text = "" & (oFrm.txtRemarks.Text & StringTable2.GetString(232) & "").Trim()
             Else
                 Me.txtRemarks.Text = ""
             End If
 
             If RecordStore.Product.ShowLogo Then
-                If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
+                If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFileName) Then
                     ' Each detail format loads a new image from the file. A file that exists but
                     ' is not a valid image still throws.
-                    Me.picLogo.Image = System.Drawing.Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    Me.picLogo.Image = System.Drawing.Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFileName)
                     Me.picLogo.Visible = True
                 Else
                     Me.picLogo.Visible = False
@@ -84,13 +84,13 @@ Partial Public Class arReceiptNormal3
             End If
 
             If RecordStore.Product.ShowCaption Then
-                Me.lblCaption.Text = StringTable2.GetString(303845) & RecordStore.Product.Caption & StringTable2.GetString(24774)
+                Me.lblCaption.Text = StringTable2.GetString(303845) & RecordStore.Product.CaptionText & StringTable2.GetString(24774)
                 Me.lblCaption.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(233748))
             End If
 
             If RecordStore.Product.ShowPaymentDate Then
                 If My.Forms.frmInvoiceDetail.chkShowPaymentDate.Checked Then
-                    Me.lblPaymentDate.Text = Format(My.Forms.frmInvoiceDetail._datePaidPicker.Value, StringTable2.GetString(22572))
+                    Me.lblPaymentDate.Text = Format(My.Forms.frmInvoiceDetail.dtpPaymentDate.Value, StringTable2.GetString(22572))
                     Me.lblPaymentDate.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(233752))
                 End If
             End If

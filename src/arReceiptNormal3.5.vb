@@ -12,35 +12,35 @@ Partial Public Class arReceiptNormal3
         Dim companyWeb As String
         Dim parts As String()
         Dim invoiceForm As frmInvoiceDetail
-        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(233756)
+        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkDefaultTitle), 1, 0) = ResourceReader.ReadInt32(233756)
         If flag Then
             ' Only document types 0 and 1 set a title. Any other index leaves txtHeaderTitle
             ' unchanged.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboDocumentType)
                 Case 0
                     TextSetter.Invoke(txtHeaderTitle, StringTable2.GetString(61831))
                 Case 1
                     TextSetter.Invoke(txtHeaderTitle, StringTable2.GetString(327282))
             End Select
         Else
-            ' Both types take the same text from _headerBillOneTextBox, so here the type only
+            ' Both types take the same text from txtDocumentTitle, so here the type only
             ' decides whether the title is set at all.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboDocumentType)
                 Case 0
-                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
                 Case 1
-                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(txtHeaderTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
             End Select
         End If
 
         ' The logo path joins DatabaseModule.MessageText with the product's LogoFileName. The
         ' same join is repeated at 38, so both places must name the same file.
-        flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
+        flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim condition As Boolean
         If flag Then
-            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            condition = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkShowLogo)
             If condition Then
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(233760) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -84,18 +84,18 @@ Partial Public Class arReceiptNormal3
 
         ' Only payment modes 0 to 3 are handled. For any other mode txtPaymentInfo keeps its
         ' previous state.
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail._payMethodComboBox)
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboPaymentMode)
             Case 0, 2
                 Holder009.Invoke(txtPaymentInfo, ResourceReader.ReadInt32(233812) <> 0)
                 ' VB's And does not short-circuit, so both sides are evaluated every time,
                 ' including the SlotHolder106 call on the label text. The note at 80 is tried
                 ' only when this check fails, so the label wins when both could apply.
-                condition = _instanceCount = ResourceReader.ReadInt32(233816) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(233820) <> 0) = ResourceReader.ReadInt32(233824), 1, 0) = ResourceReader.ReadInt32(233828)
+                condition = _instanceCount = ResourceReader.ReadInt32(233816) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentLabel)), "", ResourceReader.ReadInt32(233820) <> 0) = ResourceReader.ReadInt32(233824), 1, 0) = ResourceReader.ReadInt32(233828)
                 If condition Then
-                    TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
+                    TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentLabel))
                 Else
-                    condition = If(_instanceCount = ResourceReader.ReadInt32(233832), 1, 0) = ResourceReader.ReadInt32(233836) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(233840) <> 0) = ResourceReader.ReadInt32(233844), 1, 0) = ResourceReader.ReadInt32(233848)
-                    If condition Then TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
+                    condition = If(_instanceCount = ResourceReader.ReadInt32(233832), 1, 0) = ResourceReader.ReadInt32(233836) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentNote)), "", ResourceReader.ReadInt32(233840) <> 0) = ResourceReader.ReadInt32(233844), 1, 0) = ResourceReader.ReadInt32(233848)
+                    If condition Then TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentNote))
                 End If
             Case 1, 3
                 Holder009.Invoke(txtPaymentInfo, ResourceReader.ReadInt32(233852) <> 0)
@@ -183,7 +183,7 @@ Partial Public Class arReceiptNormal3
                 ' SelfHolder042 first.
                 parts(ResourceReader.ReadInt32(234108)) = RecordStore.Product.Address
                 parts(ResourceReader.ReadInt32(234112)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(234116)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(234116)) = SelfHolder042.Execute(RecordStore.Product.ZipCode)
                 parts(ResourceReader.ReadInt32(234120)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(234124)) = SelfHolder042.Execute(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(234128)) = StringTable2.GetString(69588)
@@ -196,7 +196,7 @@ Partial Public Class arReceiptNormal3
                 parts(ResourceReader.ReadInt32(234148)) = ""
                 parts(ResourceReader.ReadInt32(234152)) = SelfHolder042.Execute(RecordStore.Product.Address)
                 parts(ResourceReader.ReadInt32(234156)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(234160)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(234160)) = SelfHolder042.Execute(RecordStore.Product.ZipCode)
                 parts(ResourceReader.ReadInt32(234164)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(234168)) = SelfHolder042.Execute(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(234172)) = StringTable2.GetString(69588)
@@ -210,7 +210,7 @@ Partial Public Class arReceiptNormal3
             parts(ResourceReader.ReadInt32(234192)) = ""
             parts(ResourceReader.ReadInt32(234196)) = RecordStore.Product.Address
             parts(ResourceReader.ReadInt32(234200)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(234204)) = SelfHolder042.Execute(RecordStore.Product.PostalCode)
+            parts(ResourceReader.ReadInt32(234204)) = SelfHolder042.Execute(RecordStore.Product.ZipCode)
             parts(ResourceReader.ReadInt32(234208)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(234212)) = SelfHolder042.Execute(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(234216)) = StringTable2.GetString(69588)
@@ -224,73 +224,73 @@ Partial Public Class arReceiptNormal3
         ' The web line is added to the text txtCompanyAddress holds at this point, so this has
         ' to follow the address block above. Running it twice would add companyWeb twice.
         If condition Then ProtectedSelfHolder040.Invoke(txtCompanyAddress, InstanceHolder095.Execute(TextConverter.Invoke(txtCompanyAddress), StringTable2.GetString(130359), companyWeb))
-        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Execute("", RecordStore.Product.TaxNumber))
+        ProtectedSelfHolder040.Invoke(txtCompanyTaxId, DayHolder.Execute("", RecordStore.Product.TaxId))
 
         ' From here on the invoice form is read through this local instead of the full
         ' ReportContext chain.
-        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
+        invoiceForm = ReportContext.ActiveDocument.InvoiceForm
         ' The printed number and the barcode come from the same txtInvoiceNumber text, so they
         ' always match.
-        ProtectedSelfHolder040.Invoke(txtInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
-        ClosingHolder.Invoke(barInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
+        ProtectedSelfHolder040.Invoke(txtInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtInvoiceNumber)))
+        ClosingHolder.Invoke(barInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtInvoiceNumber)))
         ' When the check fails, the field is set to an empty string instead of keeping its
         ' previous text.
-        condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm._customerIdTextBox), CObj(ResourceReader.ReadInt32(234256)), ResourceReader.ReadInt32(234260) <> 0)
+        condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.txtClientCode), CObj(ResourceReader.ReadInt32(234256)), ResourceReader.ReadInt32(234260) <> 0)
         If condition Then
-            ProtectedSelfHolder040.Invoke(txtClientCode, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerIdTextBox)))
+            ProtectedSelfHolder040.Invoke(txtClientCode, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtClientCode)))
         Else
             ProtectedSelfHolder040.Invoke(txtClientCode, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtClientName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerNameTextBox))))
-        ProtectedSelfHolder040.Invoke(txtClientAddress, SelfHolder042.Execute(Holder045.Invoke(invoiceForm._addressTextBox)))
+        ProtectedSelfHolder040.Invoke(txtClientName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtClientName))))
+        ProtectedSelfHolder040.Invoke(txtClientAddress, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtAddress)))
 
         ' The tax id label and value are switched together, and the value is filled only in
         ' the first branch.
-        condition = If(SlotHolder106.Execute(SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerTaxIdTextBox)), "", ResourceReader.ReadInt32(234264) <> 0) = ResourceReader.ReadInt32(234268), 1, 0) = ResourceReader.ReadInt32(234272)
+        condition = If(SlotHolder106.Execute(SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtClientTaxId)), "", ResourceReader.ReadInt32(234264) <> 0) = ResourceReader.ReadInt32(234268), 1, 0) = ResourceReader.ReadInt32(234272)
         If condition Then
             Holder009.Invoke(lblClientTaxId, ResourceReader.ReadInt32(234276) <> 0)
             Holder009.Invoke(txtClientTaxId, ResourceReader.ReadInt32(234280) <> 0)
-            ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm._customerTaxIdTextBox))))
+            ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtClientTaxId))))
         Else
             Holder009.Invoke(lblClientTaxId, ResourceReader.ReadInt32(234284) <> 0)
             Holder009.Invoke(txtClientTaxId, ResourceReader.ReadInt32(234288) <> 0)
         End If
         ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Execute("", Holder045.Invoke(invoiceForm._customerAmphurTextBox)))
 
-        condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm._customerNameTextBox), CObj(ResourceReader.ReadInt32(234292)), ResourceReader.ReadInt32(234296) <> 0)
-        If condition Then ProtectedSelfHolder040.Invoke(txtClientPhone, Holder045.Invoke(invoiceForm._addressTextBox))
+        condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.txtClientName), CObj(ResourceReader.ReadInt32(234292)), ResourceReader.ReadInt32(234296) <> 0)
+        If condition Then ProtectedSelfHolder040.Invoke(txtClientPhone, Holder045.Invoke(invoiceForm.txtCompanyAddress))
 
         ' Every branch below starts from the text txtClientPhone already holds, so the
         ' assignment at 217 has to come first. When that check fails, phone and fax are added
         ' to whatever the control held before.
-        condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._telephoneTextBox), "", ResourceReader.ReadInt32(234300) <> 0) = ResourceReader.ReadInt32(234304), 1, 0) = ResourceReader.ReadInt32(234308) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234312) <> 0) = ResourceReader.ReadInt32(234316), 1, 0) = ResourceReader.ReadInt32(234320)
+        condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtPhone), "", ResourceReader.ReadInt32(234300) <> 0) = ResourceReader.ReadInt32(234304), 1, 0) = ResourceReader.ReadInt32(234308) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtFax), "", ResourceReader.ReadInt32(234312) <> 0) = ResourceReader.ReadInt32(234316), 1, 0) = ResourceReader.ReadInt32(234320)
         If condition Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(234324))
             parts(ResourceReader.ReadInt32(234328)) = TextConverter.Invoke(txtClientPhone)
             parts(ResourceReader.ReadInt32(234332)) = StringTable2.GetString(327459)
-            parts(ResourceReader.ReadInt32(234336)) = Holder045.Invoke(invoiceForm._telephoneTextBox)
+            parts(ResourceReader.ReadInt32(234336)) = Holder045.Invoke(invoiceForm.txtPhone)
             parts(ResourceReader.ReadInt32(234340)) = StringTable2.GetString(327476)
-            parts(ResourceReader.ReadInt32(234344)) = Holder045.Invoke(invoiceForm._facsimileTextBox)
+            parts(ResourceReader.ReadInt32(234344)) = Holder045.Invoke(invoiceForm.txtFax)
             ProtectedSelfHolder040.Invoke(txtClientPhone, SharedHolder031.Execute(parts))
         Else
-            condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._telephoneTextBox), "", ResourceReader.ReadInt32(234348) <> 0) = ResourceReader.ReadInt32(234352), 1, 0) = ResourceReader.ReadInt32(234356) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234360) <> 0) = ResourceReader.ReadInt32(234364)
+            condition = If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtPhone), "", ResourceReader.ReadInt32(234348) <> 0) = ResourceReader.ReadInt32(234352), 1, 0) = ResourceReader.ReadInt32(234356) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtFax), "", ResourceReader.ReadInt32(234360) <> 0) = ResourceReader.ReadInt32(234364)
             If condition Then
-                ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm._telephoneTextBox)))
+                ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm.txtPhone)))
             Else
-                condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm._telephoneTextBox), "", ResourceReader.ReadInt32(234368) <> 0) = ResourceReader.ReadInt32(234372) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234376) <> 0) = ResourceReader.ReadInt32(234380), 1, 0) = ResourceReader.ReadInt32(234384)
+                condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtPhone), "", ResourceReader.ReadInt32(234368) <> 0) = ResourceReader.ReadInt32(234372) And If(SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtFax), "", ResourceReader.ReadInt32(234376) <> 0) = ResourceReader.ReadInt32(234380), 1, 0) = ResourceReader.ReadInt32(234384)
                 If condition Then
-                    ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327476), Holder045.Invoke(invoiceForm._facsimileTextBox)))
+                    ProtectedSelfHolder040.Invoke(txtClientPhone, InstanceHolder095.Execute(TextConverter.Invoke(txtClientPhone), StringTable2.GetString(327476), Holder045.Invoke(invoiceForm.txtFax)))
                 Else
-                    condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm._telephoneTextBox), "", ResourceReader.ReadInt32(234388) <> 0) = ResourceReader.ReadInt32(234392) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm._facsimileTextBox), "", ResourceReader.ReadInt32(234396) <> 0) = ResourceReader.ReadInt32(234400)
+                    condition = SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtPhone), "", ResourceReader.ReadInt32(234388) <> 0) = ResourceReader.ReadInt32(234392) And SlotHolder106.Execute(Holder045.Invoke(invoiceForm.txtFax), "", ResourceReader.ReadInt32(234396) <> 0) = ResourceReader.ReadInt32(234400)
                     If condition Then ProtectedSelfHolder040.Invoke(txtClientPhone, TextConverter.Invoke(txtClientPhone))
                 End If
             End If
         End If
 
-        ProtectedSelfHolder040.Invoke(txtInvoiceDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm._dateInvoicePicker), CType(ResourceReader.ReadInt32(234404), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtInvoiceDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpInvoiceDate), CType(ResourceReader.ReadInt32(234404), DateFormat))))
         ' The barcode data was set at 195 whether or not it is shown. This check only decides
         ' its display.
-        condition = BoolConverter.Invoke(invoiceForm._printBarcodeCheckBox)
+        condition = BoolConverter.Invoke(invoiceForm.chkShowBarcode)
         If condition Then
             Holder009.Invoke(barInvoiceNumber, ResourceReader.ReadInt32(234408) <> 0)
         Else
@@ -298,7 +298,7 @@ Partial Public Class arReceiptNormal3
         End If
         ' The date text is set at 243 in every case, and the label and value are switched
         ' together.
-        condition = BoolConverter.Invoke(invoiceForm._dateInvoiceCheckBox)
+        condition = BoolConverter.Invoke(invoiceForm.chkShowDate)
         If condition Then
             Holder009.Invoke(txtInvoiceDate, ResourceReader.ReadInt32(234416) <> 0)
             Holder009.Invoke(lblInvoiceDate, ResourceReader.ReadInt32(234420) <> 0)
