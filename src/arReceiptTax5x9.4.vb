@@ -8,7 +8,7 @@ Partial Public Class arReceiptTax5x9
         ' Without an invoice number only the figures and reference are cleared; the discount
         ' label, remarks and payment fields keep whatever they last held.
         If Me.txtInvoiceNo.Text = "" Then
-            With ReportContext.ActiveDocument.InvoiceDetail
+            With ReportContext.ActiveDocument.FormInvoiceDetail
                 Me.txtSubTotal.Text = ""
                 Me.txtDiscount.Text = ""
                 Me.txtNetTotal.Text = ""
@@ -24,35 +24,35 @@ Partial Public Class arReceiptTax5x9
             End With
 
         Else
-            With ReportContext.ActiveDocument.InvoiceDetail
+            With ReportContext.ActiveDocument.FormInvoiceDetail
                 ' Unsaved invoices print the entry screen's default amount in every figure field,
                 ' and remarks, reference and payment details are left as they were.
                 If CBool(.IsSaved) Then
 
                     ' CDbl throws on empty or non-numeric entry text, so every amount field on the
                     ' invoice screen must hold a number once the invoice is saved.
-                    Me.txtSubTotal.Text = Format(CDbl(._netTotalTextBox.Text), StringTable2.GetString(9062))
-                    Me.txtDiscount.Text = Format(CDbl(._discountTextBox.Text), StringTable2.GetString(9062))
-                    Me.lblDiscount.Text = StringTable2.GetString(295484) & ._discountPercentTextBox.Text & StringTable2.GetString(10647)
-                    Me.txtTax.Text = Format(CDbl(._vatTextBox.Text), StringTable2.GetString(9062))
+                    Me.txtSubTotal.Text = Format(CDbl(.txtSubTotal.Text), StringTable2.GetString(9062))
+                    Me.txtDiscount.Text = Format(CDbl(.txtDiscountAmount.Text), StringTable2.GetString(9062))
+                    Me.lblDiscount.Text = StringTable2.GetString(295484) & .txtDiscountPercent.Text & StringTable2.GetString(10647)
+                    Me.txtTax.Text = Format(CDbl(.txtTax.Text), StringTable2.GetString(9062))
                     Me.txtTax2.Text = Format(CDbl(.txtSecondTax.Text), StringTable2.GetString(9062))
                     If CInt(.InvoiceType) = ResourceReader.ReadInt32(236968) Then
                         ' This reads back the discount and taxes already formatted on this report,
                         ' so those lines must run first and the format must give text CDbl can
                         ' parse. With subtotal 100, discount 10, tax 5 and second tax 3, this
                         ' branch gives 82 and the other gives 85.
-                        Me.txtNetTotal.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtTax.Text) - CDbl(Me.txtTax2.Text), StringTable2.GetString(9062))
+                        Me.txtNetTotal.Text = Format(CDbl(.txtSubTotal.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtTax.Text) - CDbl(Me.txtTax2.Text), StringTable2.GetString(9062))
                     Else
-                        Me.txtNetTotal.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtTax.Text), StringTable2.GetString(9062))
+                        Me.txtNetTotal.Text = Format(CDbl(.txtSubTotal.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtTax.Text), StringTable2.GetString(9062))
                     End If
-                    Me.txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                    Me.txtTotal.Text = Format(CDbl(.txtTotal.Text), StringTable2.GetString(9062))
                     ' The amount in words comes from the total re-parsed from its formatted text,
                     ' so it follows the printed figure rather than the raw entry.
                     Me.txtTotalInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(Me.txtTotal.Text)))
                     If CBool(.IncludeReference) Then
                         ' Every occurrence of that string is removed before trimming, not just a
                         ' leading one.
-                        Me.txtReference.Text = "" & Trim(Replace(._referenceDocTextBox.Text, StringTable2.GetString(232), ""))
+                        Me.txtReference.Text = "" & Trim(Replace(.txtReference.Text, StringTable2.GetString(232), ""))
                     Else
                         Me.txtReference.Text = ""
                     End If
@@ -74,7 +74,7 @@ Partial Public Class arReceiptTax5x9
                             Me.txtPaymentMode.Visible = ResourceReader.ReadInt32(237008) <> 0
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237012) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237016) <> 0
-                            Me.txtBankName.Text = ._bankComboBox.Text
+                            Me.txtBankName.Text = .cboBank.Text
                             Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237020) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237024) <> 0
@@ -83,7 +83,7 @@ Partial Public Class arReceiptTax5x9
                             Me.txtPaymentMode.Visible = ResourceReader.ReadInt32(237032) <> 0
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237036) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237040) <> 0
-                            Me.txtBankName.Text = ._bankComboBox.Text
+                            Me.txtBankName.Text = .cboBank.Text
                             Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237044) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237048) <> 0
@@ -92,31 +92,31 @@ Partial Public Class arReceiptTax5x9
                             Me.txtPaymentMode.Visible = ResourceReader.ReadInt32(237056) <> 0
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237060) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237064) <> 0
-                            Me.txtBankName.Text = ._bankComboBox.Text
+                            Me.txtBankName.Text = .cboBank.Text
                             Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237068) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237072) <> 0
                     End Select
-                    Me.txtRemarks.Text = ._remarkTextBox.Text
+                    Me.txtRemarks.Text = .txtRemarks.Text
                 Else
-                    Me.txtSubTotal.Text = .txtEmptyValue.Text
-                    Me.txtDiscount.Text = .txtEmptyValue.Text
-                    Me.lblDiscount.Text = StringTable2.GetString(295484) & ._discountPercentTextBox.Text & StringTable2.GetString(10647)
-                    Me.txtTax.Text = .txtEmptyValue.Text
-                    Me.txtTax2.Text = .txtEmptyValue.Text
-                    Me.txtNetTotal.Text = .txtEmptyValue.Text
-                    Me.txtTotal.Text = .txtEmptyValue.Text
+                    Me.txtSubTotal.Text = .txtDefaultAmount.Text
+                    Me.txtDiscount.Text = .txtDefaultAmount.Text
+                    Me.lblDiscount.Text = StringTable2.GetString(295484) & .txtDiscountPercent.Text & StringTable2.GetString(10647)
+                    Me.txtTax.Text = .txtDefaultAmount.Text
+                    Me.txtTax2.Text = .txtDefaultAmount.Text
+                    Me.txtNetTotal.Text = .txtDefaultAmount.Text
+                    Me.txtTotal.Text = .txtDefaultAmount.Text
                     Me.txtTotalInWords.Text = ""
                 End If
             End With
         End If
 
-        If RecordStore.Product.ShowLogo Then
+        If RecordStore.Defaults.ShowLogo Then
             ' The logo path is the prefix joined directly to the file name with no separator, so
             ' the prefix must end with one. Image.FromFile keeps the file open until the image is
             ' disposed.
-            If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-                Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+            If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName) Then
+                Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName)
                 Me.picLogo.Visible = ResourceReader.ReadInt32(237076) <> 0
             Else
                 Me.picLogo.Visible = ResourceReader.ReadInt32(237080) <> 0
@@ -128,27 +128,27 @@ Partial Public Class arReceiptTax5x9
         ' The previous due needs both the shop default and the invoice flag, while the previous
         ' balance below needs only the invoice flag.
         If RecordStore.Defaults.ShowPreviousDue Then
-            If CBool(ReportContext.ActiveDocument.InvoiceDetail.ShowPreviousBalance) Then
+            If CBool(ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance) Then
                 ' CDbl throws if the previous balance is empty or not numeric.
-                Me.txtPreviousDue.Text = Format(CDbl(ReportContext.ActiveDocument.InvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
+                Me.txtPreviousDue.Text = Format(CDbl(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
                 Me.txtPreviousDue.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(237088))
             End If
         End If
 
-        If CBool(ReportContext.ActiveDocument.InvoiceDetail.ShowPreviousBalance) Then
-            Me.txtPreviousBalance.Text = Format(CDbl(ReportContext.ActiveDocument.InvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
+        If CBool(ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance) Then
+            Me.txtPreviousBalance.Text = Format(CDbl(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
             Me.txtPreviousBalance.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(237092))
         End If
 
         ' Only the label prefix depends on the invoice type; the customer name is always taken
         ' from the entry screen.
-        If CInt(ReportContext.ActiveDocument.InvoiceDetail.InvoiceType) = ResourceReader.ReadInt32(237096) Then
-            Me.lblCustomer.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox.Text & StringTable2.GetString(10647)
+        If CInt(ReportContext.ActiveDocument.FormInvoiceDetail.InvoiceType) = ResourceReader.ReadInt32(237096) Then
+            Me.lblCustomer.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.FormInvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
         Else
-            Me.lblCustomer.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox.Text & StringTable2.GetString(10647)
+            Me.lblCustomer.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.FormInvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
         End If
 
-        With ReportContext.ActiveDocument.InvoiceDetail
+        With ReportContext.ActiveDocument.FormInvoiceDetail
             Select Case CInt(.PrintMode)
                 ' This range covers three consecutive print modes starting at the value read.
                 Case ResourceReader.ReadInt32(237100) To ResourceReader.ReadInt32(237100) + 2

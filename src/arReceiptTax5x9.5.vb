@@ -17,12 +17,12 @@ Partial Public Class arReceiptTax5x9
         Dim frm As frmInvoiceDetail
         ' blnFlag picks one of the two heading tables below. In both tables the font family is
         ' the same string (295511); only the size and style change from case to case.
-        Dim blnFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ConstantTable.ReadInt32(237144)
+        Dim blnFlag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkAlternateTitle), 1, 0) = ConstantTable.ReadInt32(237144)
 
         If blnFlag Then
             ' The title type minus a base from ConstantTable gives the case index. Any result
             ' outside 0 to 8 matches no Case, so lblTitle keeps its designer text and font.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(237148)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbTitleType) - ConstantTable.ReadInt32(237148)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     ' The size comes from ReadSingle, and the style is an Int32 cast to
@@ -58,7 +58,7 @@ Partial Public Class arReceiptTax5x9
             ' This table subtracts its own base (237224), not the one used above. Cases 0, 1,
             ' 2 and 5 show the same fixed strings as the first table. Cases 3, 4, 6, 7 and 8
             ' take the heading from the invoice screen's _headerBillOneTextBox instead.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ConstantTable.ReadInt32(237224)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbTitleType) - ConstantTable.ReadInt32(237224)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237228), CType(ConstantTable.ReadInt32(237232), FontStyle)))
@@ -92,15 +92,15 @@ Partial Public Class arReceiptTax5x9
         End If
 
         'Company logo
-        blnFlag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
+        blnFlag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         ' blnFlag is reused here. Its heading value is no longer read after the Select blocks.
         Dim blnCheck As Boolean
         If blnFlag Then
-            blnCheck = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            blnCheck = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If blnCheck Then
                 ' The path passed to SelfHolder013 is the same expression that SlotHolder115
                 ' tested just above. Keep the two in step if the logo location changes.
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(picLogo, ConstantTable.ReadInt32(237300) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -142,7 +142,7 @@ Partial Public Class arReceiptTax5x9
         End If
 
         'Company name
-        blnCheck = If(SlotHolder106.Apply(RecordStore.Product.Tagline, "", ConstantTable.ReadInt32(237352) <> 0) = ConstantTable.ReadInt32(237356), 1, 0) = ConstantTable.ReadInt32(237360)
+        blnCheck = If(SlotHolder106.Apply(RecordStore.Product.CompanyTagline, "", ConstantTable.ReadInt32(237352) <> 0) = ConstantTable.ReadInt32(237356), 1, 0) = ConstantTable.ReadInt32(237360)
         If blnCheck Then
             ' The five slots are written through indexes read from ConstantTable. The length
             ' read here must cover every one of them, or the assignments throw
@@ -151,7 +151,7 @@ Partial Public Class arReceiptTax5x9
             arrText(ConstantTable.ReadInt32(237368)) = ""
             arrText(ConstantTable.ReadInt32(237372)) = SelfHolder042.Apply(RecordStore.Product.CompanyName)
             arrText(ConstantTable.ReadInt32(237376)) = StringTable2.GetString(344)
-            arrText(ConstantTable.ReadInt32(237380)) = RecordStore.Product.Tagline
+            arrText(ConstantTable.ReadInt32(237380)) = RecordStore.Product.CompanyTagline
             arrText(ConstantTable.ReadInt32(237384)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Apply(arrText))
         Else
@@ -160,9 +160,9 @@ Partial Public Class arReceiptTax5x9
 
         'Phone numbers
         strPhone = String.Empty
-        ' UseLocalLabels chooses between two prefix sets: 295710/295725/295746 or
+        ' ShowContactLabels chooses between two prefix sets: 295710/295725/295746 or
         ' 295765/295780/295797.
-        blnCheck = If(RecordStore.Product.UseLocalLabels, 1, 0) = ConstantTable.ReadInt32(237388)
+        blnCheck = If(RecordStore.Product.ShowContactLabels, 1, 0) = ConstantTable.ReadInt32(237388)
         If blnCheck Then
             ' VB And does not short-circuit, so both SlotHolder106 calls always run, even when
             ' the first result already settles the test.
@@ -213,7 +213,7 @@ Partial Public Class arReceiptTax5x9
         End If
 
         'Company address
-        blnCheck = If(RecordStore.Product.UseLocalLabels, 1, 0) = ConstantTable.ReadInt32(237584)
+        blnCheck = If(RecordStore.Product.ShowContactLabels, 1, 0) = ConstantTable.ReadInt32(237584)
         If blnCheck Then
             ' City is compared against string 109006. The result only picks which separator
             ' strings are used between the address parts.
@@ -223,29 +223,29 @@ Partial Public Class arReceiptTax5x9
                 ' eleven assignments, so the length must allow for all of them.
                 arrText = StringArrayFactory.CreateStringArray(ConstantTable.ReadInt32(237596))
                 arrText(ConstantTable.ReadInt32(237600)) = ""
-                arrText(ConstantTable.ReadInt32(237604)) = RecordStore.Product.Address
-                ' The two UseLocalLabels layouts differ only in the separators after
-                ' Address and Area (69591/69588 here, 69574/69581 below). The layout
+                arrText(ConstantTable.ReadInt32(237604)) = RecordStore.Product.Address1
+                ' The two ShowContactLabels layouts differ only in the separators after
+                ' Address1 and Address2 (69591/69588 here, 69574/69581 below). The layout
                 ' without labels uses 69588 throughout.
                 arrText(ConstantTable.ReadInt32(237608)) = StringTable2.GetString(69591)
-                arrText(ConstantTable.ReadInt32(237612)) = SelfHolder042.Apply(RecordStore.Product.Area)
+                arrText(ConstantTable.ReadInt32(237612)) = SelfHolder042.Apply(RecordStore.Product.Address2)
                 arrText(ConstantTable.ReadInt32(237616)) = StringTable2.GetString(69588)
                 arrText(ConstantTable.ReadInt32(237620)) = SelfHolder042.Apply(RecordStore.Product.City)
                 arrText(ConstantTable.ReadInt32(237624)) = StringTable2.GetString(69588)
-                arrText(ConstantTable.ReadInt32(237628)) = SelfHolder042.Apply(RecordStore.Product.Country)
+                arrText(ConstantTable.ReadInt32(237628)) = SelfHolder042.Apply(RecordStore.Product.State)
                 arrText(ConstantTable.ReadInt32(237632)) = StringTable2.GetString(130359)
                 arrText(ConstantTable.ReadInt32(237636)) = strPhone
                 ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Apply(arrText))
             Else
                 arrText = StringArrayFactory.CreateStringArray(ConstantTable.ReadInt32(237640))
                 arrText(ConstantTable.ReadInt32(237644)) = ""
-                arrText(ConstantTable.ReadInt32(237648)) = SelfHolder042.Apply(RecordStore.Product.Address)
+                arrText(ConstantTable.ReadInt32(237648)) = SelfHolder042.Apply(RecordStore.Product.Address1)
                 arrText(ConstantTable.ReadInt32(237652)) = StringTable2.GetString(69574)
-                arrText(ConstantTable.ReadInt32(237656)) = SelfHolder042.Apply(RecordStore.Product.Area)
+                arrText(ConstantTable.ReadInt32(237656)) = SelfHolder042.Apply(RecordStore.Product.Address2)
                 arrText(ConstantTable.ReadInt32(237660)) = StringTable2.GetString(69581)
                 arrText(ConstantTable.ReadInt32(237664)) = SelfHolder042.Apply(RecordStore.Product.City)
                 arrText(ConstantTable.ReadInt32(237668)) = StringTable2.GetString(69588)
-                arrText(ConstantTable.ReadInt32(237672)) = SelfHolder042.Apply(RecordStore.Product.Country)
+                arrText(ConstantTable.ReadInt32(237672)) = SelfHolder042.Apply(RecordStore.Product.State)
                 arrText(ConstantTable.ReadInt32(237676)) = StringTable2.GetString(130359)
                 arrText(ConstantTable.ReadInt32(237680)) = strPhone
                 ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Apply(arrText))
@@ -253,13 +253,13 @@ Partial Public Class arReceiptTax5x9
         Else
             arrText = StringArrayFactory.CreateStringArray(ConstantTable.ReadInt32(237684))
             arrText(ConstantTable.ReadInt32(237688)) = ""
-            arrText(ConstantTable.ReadInt32(237692)) = RecordStore.Product.Address
+            arrText(ConstantTable.ReadInt32(237692)) = RecordStore.Product.Address1
             arrText(ConstantTable.ReadInt32(237696)) = StringTable2.GetString(69588)
-            arrText(ConstantTable.ReadInt32(237700)) = SelfHolder042.Apply(RecordStore.Product.Area)
+            arrText(ConstantTable.ReadInt32(237700)) = SelfHolder042.Apply(RecordStore.Product.Address2)
             arrText(ConstantTable.ReadInt32(237704)) = StringTable2.GetString(69588)
             arrText(ConstantTable.ReadInt32(237708)) = SelfHolder042.Apply(RecordStore.Product.City)
             arrText(ConstantTable.ReadInt32(237712)) = StringTable2.GetString(69588)
-            arrText(ConstantTable.ReadInt32(237716)) = SelfHolder042.Apply(RecordStore.Product.Country)
+            arrText(ConstantTable.ReadInt32(237716)) = SelfHolder042.Apply(RecordStore.Product.State)
             arrText(ConstantTable.ReadInt32(237720)) = StringTable2.GetString(130359)
             arrText(ConstantTable.ReadInt32(237724)) = strPhone
             ProtectedSelfHolder040.Invoke(txtDetails, SharedHolder031.Apply(arrText))
@@ -272,14 +272,14 @@ Partial Public Class arReceiptTax5x9
         frm = ReportContext.ActiveDocument.InvoiceDetail
         ' From here on everything is read from the invoice screen at print time. Nothing is
         ' taken from stored invoice data.
-        ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Apply(Holder045.Invoke(frm._invoiceIdTextBox)))
+        ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Apply(Holder045.Invoke(frm.txtReceiptNo)))
         ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(frm._grandTotalTextBox))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(frm.txtAmountInWords))))
-        ProtectedSelfHolder040.Invoke(txtPaymentMode, DayHolder.Apply("", Holder045.Invoke(frm._payMethodComboBox)))
+        ProtectedSelfHolder040.Invoke(txtPaymentMode, DayHolder.Apply("", Holder045.Invoke(frm.cmbPaymentMode)))
         ' The cheque number and bank name are held in locals so a prefix can be added before
         ' they are combined into the payment details.
-        strChequeNo = SelfHolder042.Apply(Holder045.Invoke(frm._bankRefTextBox))
-        strBankName = SelfHolder042.Apply(Holder045.Invoke(frm._bankComboBox))
+        strChequeNo = SelfHolder042.Apply(Holder045.Invoke(frm.txtChequeNo))
+        strBankName = SelfHolder042.Apply(Holder045.Invoke(frm.txtBankName))
         ' chkCheque picks the prefix pair: 327491/295780 when checked, 327508/327523 when not.
         ' The tests look at the unprefixed text, so a prefix is added only when the raw value
         ' passes.
@@ -303,22 +303,22 @@ Partial Public Class arReceiptTax5x9
         ' The receipt date goes through GuaranteeHolder, SelfHolder042 and InstanceHolder070
         ' before it is formatted. The cheque date below is formatted directly from the picker.
         ' Each uses its own DateFormat entry.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(frm._dateInvoicePicker)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(frm.dtpReceiptDate)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(frm._datePaidPicker), CType(ConstantTable.ReadInt32(237788), DateFormat))))
 
         ' When this test fails, txtRemarks is not assigned in this method.
-        blnCheck = If(SlotHolder106.Apply(Holder045.Invoke(frm._remarkTextBox), "", ConstantTable.ReadInt32(237792) <> 0) = ConstantTable.ReadInt32(237796), 1, 0) = ConstantTable.ReadInt32(237800)
+        blnCheck = If(SlotHolder106.Apply(Holder045.Invoke(frm.txtRemarks), "", ConstantTable.ReadInt32(237792) <> 0) = ConstantTable.ReadInt32(237796), 1, 0) = ConstantTable.ReadInt32(237800)
         If blnCheck Then
             ' This call sets lblRemarks on the invoice form, not a control on the report.
-            ProtectedSelfHolder136.Invoke(frm.NotesLabel, ConstantTable.ReadInt32(237804) <> 0)
-            ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(frm._remarkTextBox)))
+            ProtectedSelfHolder136.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237804) <> 0)
+            ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(frm.txtRemarks)))
         Else
-            ProtectedSelfHolder136.Invoke(frm.NotesLabel, ConstantTable.ReadInt32(237808) <> 0)
+            ProtectedSelfHolder136.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237808) <> 0)
         End If
 
         ' The value and its label each read their own constant. Keep the pair in step when
         ' changing them, so a label is never shown without its value or the other way round.
-        blnCheck = BoolConverter.Invoke(frm._dateInvoiceCheckBox)
+        blnCheck = BoolConverter.Invoke(frm.chkShowDate)
         If blnCheck Then
             Holder009.Invoke(txtReceiptDate, ConstantTable.ReadInt32(237812) <> 0)
             Holder009.Invoke(lblReceiptDate, ConstantTable.ReadInt32(237816) <> 0)
