@@ -13,7 +13,7 @@ Partial Public Class arReceiptTaxA5
 
             ' Only this one document index changes orientation and paper size. Every other
             ' document keeps the report's own page defaults.
-            Select Case frmInvoiceDetail.cmbInvoiceType.SelectedIndex
+            Select Case frmInvoiceDetail.cmbDocument.SelectedIndex
                 Case Support.ResourceReader.ReadInt32(280652)
                     .Orientation = CType(Support.ResourceReader.ReadInt32(280656), PageOrientation)
                     .PaperKind = CType(Support.ResourceReader.ReadInt32(280660), System.Drawing.Printing.PaperKind)
@@ -61,38 +61,38 @@ Partial Public Class arReceiptTaxA5
 
         With frmInvoiceDetail
             If .chk_Servicio.Checked Then
-                txtDescripItem.Text = Trim(CStr(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280672)).Value)) & Support.StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280676)).Value))
+                txtDescripItem.Text = Trim(CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280672)).Value)) & Support.StringTable2.GetString(69588) & Trim(CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280676)).Value))
             Else
-                txtDescripItem.Text = Trim(CStr(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280680)).Value))
+                txtDescripItem.Text = Trim(CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280680)).Value))
             End If
 
             ' Extra detail is appended only when its cell is non-blank and chkShowDetail is
             ' checked.
-            If Trim(CStr(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280684)).Value)) <> "" Then
-                If ._chkShowDetail.Checked Then
-                    txtDescripItem.Text = txtDescripItem.Text & Support.StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280700)).Value))
+            If Trim(CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280684)).Value)) <> "" Then
+                If .chkShowDetail.Checked Then
+                    txtDescripItem.Text = txtDescripItem.Text & Support.StringTable2.GetString(130359) & Trim(CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280700)).Value))
                 End If
             End If
 
             ' CDbl throws if the quantity cell is empty or not numeric. The same applies to the
             ' price, discount and amount cells below.
-            txtQuantityDetail.Text = Format(CDbl(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280704)).Value), Support.StringTable2.GetString(9062))
-            txtVatIDDetail.Text = Trim(CStr(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280708)).Value))
+            txtQuantityDetail.Text = Format(CDbl(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280704)).Value), Support.StringTable2.GetString(9062))
+            txtVatIDDetail.Text = Trim(CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280708)).Value))
         End With
 
         If frmInvoiceDetail._chkPrintMoney.Checked Then
             With frmInvoiceDetail
-                txtPriceDetail.Text = Format(CDbl(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280712)).Value), Support.StringTable2.GetString(9062))
+                txtPriceDetail.Text = Format(CDbl(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280712)).Value), Support.StringTable2.GetString(9062))
 
                 ' Checked shows the discount as a formatted amount. Otherwise the raw cell value
                 ' is shown with a fixed suffix appended.
                 If frmInvoiceDetail._discountBahtRadio.Checked Then
-                    txtAmountDiscountDetail.Text = Format(CDbl(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280716)).Value), Support.StringTable2.GetString(9062))
+                    txtAmountDiscountDetail.Text = Format(CDbl(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280716)).Value), Support.StringTable2.GetString(9062))
                 Else
-                    txtAmountDiscountDetail.Text = CStr(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280720)).Value & Support.StringTable2.GetString(10647))
+                    txtAmountDiscountDetail.Text = CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280720)).Value & Support.StringTable2.GetString(10647))
                 End If
 
-                txtAmountWTax.Text = Format(CDbl(._dataGridView.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280724)).Value), Support.StringTable2.GetString(9062))
+                txtAmountWTax.Text = Format(CDbl(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280724)).Value), Support.StringTable2.GetString(9062))
             End With
 
             ' The total adds the formatted text shown in the amount field, not the raw cell value,
@@ -100,9 +100,9 @@ Partial Public Class arReceiptTaxA5
             _runningTotal += CDbl(txtAmountWTax.Text)
         Else
             With frmInvoiceDetail
-                txtPriceDetail.Text = .txtEmptyValue.Text
-                txtAmountDiscountDetail.Text = .txtEmptyValue.Text
-                txtAmountWTax.Text = .txtEmptyValue.Text
+                txtPriceDetail.Text = .lblEmpty.Text
+                txtAmountDiscountDetail.Text = .lblEmpty.Text
+                txtAmountWTax.Text = .lblEmpty.Text
             End With
         End If
 

@@ -28,35 +28,35 @@ Partial Class arReceiptTaxA5
             End With
         Else
             With frmInvoiceDetail
-                If ._vatIncludeCheckBox.Checked Then
+                If .chkApplyTax.Checked Then
                     ' CDbl throws on empty or non-numeric text, so each form amount field must
                     ' hold a number before the receipt is built.
-                    txtTotalHT.Text = Format(CDbl(._netTotalTextBox.Text), StringTable2.GetString(9062))
-                    txtDiscount.Text = Format(CDbl(._discountTextBox.Text), StringTable2.GetString(9062))
-                    lblTaxRate.Text = StringTable2.GetString(295484) & ._vatRateTextBox.Text & StringTable2.GetString(10647)
-                    txtDeposit.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
+                    txtTotalHT.Text = Format(CDbl(.txtTotalHT.Text), StringTable2.GetString(9062))
+                    txtDiscount.Text = Format(CDbl(.txtDiscountAmount.Text), StringTable2.GetString(9062))
+                    lblTaxRate.Text = StringTable2.GetString(295484) & .txtTaxRate.Text & StringTable2.GetString(10647)
+                    txtDeposit.Text = Format(CDbl(.txtDeposit.Text), StringTable2.GetString(9062))
                     txtRetention.Text = Format(CDbl(.txtRetentionAmount.Text), StringTable2.GetString(9062))
                     ' Retention is subtracted only when the tax mode index equals the value read
                     ' here. Otherwise it is printed but left out of the net.
-                    If ._taxTypeComboBox.SelectedIndex = ResourceReader.ReadInt32(280740) Then
-                        txtNetAmount.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text) - CDbl(txtRetention.Text), StringTable2.GetString(9062))
+                    If .cboTaxMode.SelectedIndex = ResourceReader.ReadInt32(280740) Then
+                        txtNetAmount.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text) - CDbl(txtRetention.Text), StringTable2.GetString(9062))
                     Else
-                        txtNetAmount.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text), StringTable2.GetString(9062))
+                        txtNetAmount.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text), StringTable2.GetString(9062))
                     End If
-                    txtTotalTTC.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                    txtTotalTTC.Text = Format(CDbl(.txtTotalTTC.Text), StringTable2.GetString(9062))
                     txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtTotalTTC.Text)))
                     txtFooterNote.Text = ""
-                    If ._printRemarkCheckBox.Checked Then
+                    If .chkShowRemarks.Checked Then
                         ' Prefixing "" turns Nothing into an empty string. Every occurrence of the
                         ' looked-up string is removed, then the result is trimmed.
-                        txtRemarks.Text = "" & Replace(._remarkTextBox.Text, StringTable2.GetString(232), "").Trim()
+                        txtRemarks.Text = "" & Replace(.txtRemarks.Text, StringTable2.GetString(232), "").Trim()
                     Else
                         txtRemarks.Text = ""
                     End If
 
                     ' Only indexes 0 to 4 are handled; any other index leaves the payment labels
                     ' unchanged. Indexes 2 to 4 also copy the bank and cheque number.
-                    Select Case ._payMethodComboBox.SelectedIndex
+                    Select Case .cboPaymentMode.SelectedIndex
                         Case 0
                             lblPaymentCash.Visible = ResourceReader.ReadInt32(280744) <> 0
                             lblPaymentCheque.Visible = ResourceReader.ReadInt32(280748) <> 0
@@ -72,8 +72,8 @@ Partial Class arReceiptTaxA5
                             lblPaymentCheque.Visible = ResourceReader.ReadInt32(280780) <> 0
                             lblPaymentTransfer.Visible = ResourceReader.ReadInt32(280784) <> 0
                             lblPaymentOther.Visible = ResourceReader.ReadInt32(280788) <> 0
-                            txtBank.Text = ._bankComboBox.Text
-                            txtChequeNo.Text = ._bankRefTextBox.Text
+                            txtBank.Text = .cboBank.Text
+                            txtChequeNo.Text = .txtChequeNo.Text
                             lblBank.Visible = ResourceReader.ReadInt32(280792) <> 0
                             lblChequeNo.Visible = ResourceReader.ReadInt32(280796) <> 0
                         Case 3
@@ -81,8 +81,8 @@ Partial Class arReceiptTaxA5
                             lblPaymentCheque.Visible = ResourceReader.ReadInt32(280804) <> 0
                             lblPaymentTransfer.Visible = ResourceReader.ReadInt32(280808) <> 0
                             lblPaymentOther.Visible = ResourceReader.ReadInt32(280812) <> 0
-                            txtBank.Text = ._bankComboBox.Text
-                            txtChequeNo.Text = ._bankRefTextBox.Text
+                            txtBank.Text = .cboBank.Text
+                            txtChequeNo.Text = .txtChequeNo.Text
                             lblBank.Visible = ResourceReader.ReadInt32(280816) <> 0
                             lblChequeNo.Visible = ResourceReader.ReadInt32(280820) <> 0
                         Case 4
@@ -90,19 +90,19 @@ Partial Class arReceiptTaxA5
                             lblPaymentCheque.Visible = ResourceReader.ReadInt32(280828) <> 0
                             lblPaymentTransfer.Visible = ResourceReader.ReadInt32(280832) <> 0
                             lblPaymentOther.Visible = ResourceReader.ReadInt32(280836) <> 0
-                            txtBank.Text = ._bankComboBox.Text
-                            txtChequeNo.Text = ._bankRefTextBox.Text
+                            txtBank.Text = .cboBank.Text
+                            txtChequeNo.Text = .txtChequeNo.Text
                             lblBank.Visible = ResourceReader.ReadInt32(280840) <> 0
                             lblChequeNo.Visible = ResourceReader.ReadInt32(280844) <> 0
                     End Select
 
-                    txtObservation.Text = ._remarkTextBox.Text
+                    txtObservation.Text = .txtObservation.Text
                 Else
                     ' Without tax, every amount field shows the same single form amount, and no
                     ' words are printed.
                     txtTotalHT.Text = ._grandTotalTextBox.Text
                     txtDiscount.Text = ._grandTotalTextBox.Text
-                    lblTaxRate.Text = StringTable2.GetString(295484) & ._vatRateTextBox.Text & StringTable2.GetString(10647)
+                    lblTaxRate.Text = StringTable2.GetString(295484) & .txtTaxRate.Text & StringTable2.GetString(10647)
                     txtDeposit.Text = ._grandTotalTextBox.Text
                     txtRetention.Text = ._grandTotalTextBox.Text
                     txtNetAmount.Text = ._grandTotalTextBox.Text
@@ -138,32 +138,32 @@ Partial Class arReceiptTaxA5
                 ' The first date field needs both the product setting and the checkbox. An
                 ' unchecked box leaves its previous text.
                 If RecordStore.Product.ShowDate Then
-                    If frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
-                        txtReceiptDate.Text = Format(frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                    If frmInvoiceDetail.chkPrintDate.Checked Then
+                        txtReceiptDate.Text = Format(frmInvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
                         txtReceiptDate.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(280872))
                     End If
                 End If
 
                 ' The second date field depends only on the checkbox.
-                If frmInvoiceDetail._dateInvoiceCheckBox.Checked Then
-                    txtReceiptDate2.Text = Format(frmInvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                If frmInvoiceDetail.chkPrintDate.Checked Then
+                    txtReceiptDate2.Text = Format(frmInvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
                     txtReceiptDate2.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(280876))
                 End If
             End With
 
             ' The title prefix is chosen by its own configured tax-mode value, separate from the
             ' one used for the net amount.
-            Select Case frmInvoiceDetail._taxTypeComboBox.SelectedIndex
+            Select Case frmInvoiceDetail.cboTaxMode.SelectedIndex
                 Case ResourceReader.ReadInt32(280880)
-                    lblReceiptTitle.Text = StringTable2.GetString(323279) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                    lblReceiptTitle.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
                 Case Else
-                    lblReceiptTitle.Text = StringTable2.GetString(295544) & frmInvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                    lblReceiptTitle.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
             End Select
 
             txtFooterNote.Text = "" & Trim(RecordStore.Product.FooterText)
 
             With frmInvoiceDetail
-                Select Case ._printFormatComboBox.SelectedIndex
+                Select Case .cboLayout.SelectedIndex
                     ' The range covers three consecutive layout indexes starting at the value
                     ' read. ActiveReports positions are in inches, so each centimetre value passes
                     ' through CmToInch.

@@ -20,7 +20,7 @@ Partial Public Class arReceiptTaxA5
             ' Subtracting the stored base moves the combo value into 0 to 8. For example, a
             ' value equal to the base selects Case 0, and base + 8 selects Case 8. There is no
             ' Case Else, so any other value leaves lblTitle with its previous text and font.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(280996)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboInvoiceType) - ResourceReader.ReadInt32(280996)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     ' Each case reads its own font size and style, so changing one invoice
@@ -55,7 +55,7 @@ Partial Public Class arReceiptTaxA5
         Else
             ' This branch uses its own base, read separately from the tax branch, so the two
             ' tables can map the combo differently.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(281072)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboInvoiceType) - ResourceReader.ReadInt32(281072)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281076), ResourceReader.ReadInt32(281080)))
@@ -90,21 +90,21 @@ Partial Public Class arReceiptTaxA5
         End If
         ' The first-copy caption needs both the page index test and the txtFirstCopyText test
         ' to pass.
-        flag = _pageIndex = ResourceReader.ReadInt32(281148) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(281152) <> 0) = ResourceReader.ReadInt32(281156), 1, 0) = ResourceReader.ReadInt32(281160)
+        flag = _pageIndex = ResourceReader.ReadInt32(281148) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstCopyText)), "", ResourceReader.ReadInt32(281152) <> 0) = ResourceReader.ReadInt32(281156), 1, 0) = ResourceReader.ReadInt32(281160)
         If flag Then
-            TextSetter.Invoke(lblCopy, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
+            TextSetter.Invoke(lblCopy, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstCopyText))
         Else
             ' The second-copy test runs only when the first one fails. If neither passes,
             ' lblCopy keeps its previous text.
-            flag = If(_pageIndex = ResourceReader.ReadInt32(281164), 1, 0) = ResourceReader.ReadInt32(281168) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(281172) <> 0) = ResourceReader.ReadInt32(281176), 1, 0) = ResourceReader.ReadInt32(281180)
-            If flag Then TextSetter.Invoke(lblCopy, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
+            flag = If(_pageIndex = ResourceReader.ReadInt32(281164), 1, 0) = ResourceReader.ReadInt32(281168) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondCopyText)), "", ResourceReader.ReadInt32(281172) <> 0) = ResourceReader.ReadInt32(281176), 1, 0) = ResourceReader.ReadInt32(281180)
+            If flag Then TextSetter.Invoke(lblCopy, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondCopyText))
         End If
         flag = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim check As Boolean
         ' Only the branch where the logo checkbox is set leaves the four header fields
         ' untouched. Every other branch resizes them through InstanceHolder126.
         If flag Then
-            check = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            check = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If check Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(281184) <> 0)
@@ -149,7 +149,7 @@ Partial Public Class arReceiptTaxA5
         ' The subtitle is compared with an empty string by SlotHolder106. The result decides
         ' whether txtCompanyName gets the multi-part form built from parts or just the company
         ' name.
-        check = If(SlotHolder106.Call(RecordStore.Product.Tagline, "", ResourceReader.ReadInt32(281236) <> 0) = ResourceReader.ReadInt32(281240), 1, 0) = ResourceReader.ReadInt32(281244)
+        check = If(SlotHolder106.Call(RecordStore.Product.CompanySubtitle, "", ResourceReader.ReadInt32(281236) <> 0) = ResourceReader.ReadInt32(281240), 1, 0) = ResourceReader.ReadInt32(281244)
         If check Then
             ' The array size and every slot index come from ResourceReader, so the order of
             ' these assignments does not set the printed order.
@@ -157,7 +157,7 @@ Partial Public Class arReceiptTaxA5
             parts(ResourceReader.ReadInt32(281252)) = ""
             parts(ResourceReader.ReadInt32(281256)) = SelfHolder042.Call(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(281260)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(281264)) = RecordStore.Product.Tagline
+            parts(ResourceReader.ReadInt32(281264)) = RecordStore.Product.CompanySubtitle
             parts(ResourceReader.ReadInt32(281268)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Call(parts))
         Else
@@ -168,9 +168,9 @@ Partial Public Class arReceiptTaxA5
         ' Starts empty, so when neither the registration nor the license number passes the
         ' checks below, the address ends with an empty slot.
         registrationText = String.Empty
-        ' UseLocalLabels picks between two sets of caption strings. The decision tree under each
+        ' ShowLabels picks between two sets of caption strings. The decision tree under each
         ' set is the same: both numbers, registration only, or license only.
-        check = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(281272)
+        check = If(RecordStore.Product.ShowLabels, 1, 0) = ResourceReader.ReadInt32(281272)
         If check Then
             flag = If(SlotHolder106.Call(RecordStore.Product.RegistrationNo, "", ResourceReader.ReadInt32(281276) <> 0) = ResourceReader.ReadInt32(281280), 1, 0) = ResourceReader.ReadInt32(281284) And If(SlotHolder106.Call(RecordStore.Product.LicenseNo, "", ResourceReader.ReadInt32(281288) <> 0) = ResourceReader.ReadInt32(281292), 1, 0) = ResourceReader.ReadInt32(281296)
             If flag Then
@@ -208,7 +208,7 @@ Partial Public Class arReceiptTaxA5
         End If
         ' registrationText must be complete before this point, because each address variant
         ' below places it in its last slot.
-        check = If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(281468)
+        check = If(RecordStore.Product.ShowLabels, 1, 0) = ResourceReader.ReadInt32(281468)
         If check Then
             ' With labels, the city is compared with string 109006, and the result picks which
             ' separators go between the address lines.
@@ -216,11 +216,11 @@ Partial Public Class arReceiptTaxA5
             If flag Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(281480))
                 parts(ResourceReader.ReadInt32(281484)) = ""
-                ' This branch and the unlabelled one pass Address unchanged, while the
+                ' This branch and the unlabelled one pass AddressLine1 unchanged, while the
                 ' other labelled branch passes it through SelfHolder042.
-                parts(ResourceReader.ReadInt32(281488)) = RecordStore.Product.Address
+                parts(ResourceReader.ReadInt32(281488)) = RecordStore.Product.AddressLine1
                 parts(ResourceReader.ReadInt32(281492)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(281496)) = SelfHolder042.Call(RecordStore.Product.Area)
+                parts(ResourceReader.ReadInt32(281496)) = SelfHolder042.Call(RecordStore.Product.AddressLine2)
                 parts(ResourceReader.ReadInt32(281500)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(281504)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(281508)) = StringTable2.GetString(69588)
@@ -231,9 +231,9 @@ Partial Public Class arReceiptTaxA5
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(281524))
                 parts(ResourceReader.ReadInt32(281528)) = ""
-                parts(ResourceReader.ReadInt32(281532)) = SelfHolder042.Call(RecordStore.Product.Address)
+                parts(ResourceReader.ReadInt32(281532)) = SelfHolder042.Call(RecordStore.Product.AddressLine1)
                 parts(ResourceReader.ReadInt32(281536)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(281540)) = SelfHolder042.Call(RecordStore.Product.Area)
+                parts(ResourceReader.ReadInt32(281540)) = SelfHolder042.Call(RecordStore.Product.AddressLine2)
                 parts(ResourceReader.ReadInt32(281544)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(281548)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(281552)) = StringTable2.GetString(69588)
@@ -245,9 +245,9 @@ Partial Public Class arReceiptTaxA5
         Else
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(281568))
             parts(ResourceReader.ReadInt32(281572)) = ""
-            parts(ResourceReader.ReadInt32(281576)) = RecordStore.Product.Address
+            parts(ResourceReader.ReadInt32(281576)) = RecordStore.Product.AddressLine1
             parts(ResourceReader.ReadInt32(281580)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(281584)) = SelfHolder042.Call(RecordStore.Product.Area)
+            parts(ResourceReader.ReadInt32(281584)) = SelfHolder042.Call(RecordStore.Product.AddressLine2)
             parts(ResourceReader.ReadInt32(281588)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(281592)) = SelfHolder042.Call(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(281596)) = StringTable2.GetString(69588)
@@ -261,12 +261,12 @@ Partial Public Class arReceiptTaxA5
         ' The form is kept in a local variable so the customer fields below all read the same
         ' screen instance.
         invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Call(Holder045.Invoke(invoiceForm._invoiceIdTextBox)))
-        ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(invoiceForm._customerNameTextBox))))
-        ProtectedSelfHolder040.Invoke(txtCustomerCode, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(invoiceForm._customerIdTextBox))))
+        ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtReceiptNo)))
+        ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtCustomerName))))
+        ProtectedSelfHolder040.Invoke(txtCustomerCode, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtCustomerCode))))
         ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(invoiceForm._telephoneTextBox)))
         customerCity = SelfHolder042.Call(Holder045.Invoke(invoiceForm._customerAmphurTextBox))
-        customerPin = SelfHolder042.Call(Holder045.Invoke(invoiceForm._postCodeTextBox))
+        customerPin = SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtPinCode))
         ' The short or long label prefixes are added to city and pin only when the value
         ' passes the empty-string comparison. Otherwise the raw value is used.
         check = BoolConverter.Invoke(invoiceForm.chkShortLabels)
@@ -283,26 +283,26 @@ Partial Public Class arReceiptTaxA5
         End If
         ' txtCustomerAddress is set only when this check on the customer name passes.
         ' Otherwise it keeps its previous text.
-        check = SlotHolder078.Call(PloverHolder.Invoke(invoiceForm._customerNameTextBox), ResourceReader.ReadInt32(281660), ResourceReader.ReadInt32(281664) <> 0)
+        check = SlotHolder078.Call(PloverHolder.Invoke(invoiceForm.txtCustomerName), ResourceReader.ReadInt32(281660), ResourceReader.ReadInt32(281664) <> 0)
         ' customerCity and customerPin must already carry their prefixes here, because
         ' InstanceHolder095 combines them with the address as they stand.
-        If check Then ProtectedSelfHolder040.Invoke(txtCustomerAddress, InstanceHolder095.Call(Holder045.Invoke(invoiceForm._addressTextBox), customerCity, customerPin))
+        If check Then ProtectedSelfHolder040.Invoke(txtCustomerAddress, InstanceHolder095.Call(Holder045.Invoke(invoiceForm.txtAddress), customerCity, customerPin))
         ' The receipt date goes through more conversions than the cheque date at 231, and each
         ' date uses its own stored format argument.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(invoiceForm._dateInvoicePicker)))), ResourceReader.ReadInt32(281668))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(invoiceForm.dtpReceiptDate)))), ResourceReader.ReadInt32(281668))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(invoiceForm._datePaidPicker), ResourceReader.ReadInt32(281672))))
-        check = If(SlotHolder106.Call(Holder045.Invoke(invoiceForm._remarkTextBox), "", ResourceReader.ReadInt32(281676) <> 0) = ResourceReader.ReadInt32(281680), 1, 0) = ResourceReader.ReadInt32(281684)
+        check = If(SlotHolder106.Call(Holder045.Invoke(invoiceForm.txtNarration), "", ResourceReader.ReadInt32(281676) <> 0) = ResourceReader.ReadInt32(281680), 1, 0) = ResourceReader.ReadInt32(281684)
         If check Then
             ' This toggles the panel on the invoice screen itself, not a control in the
             ' report.
             ProtectedSelfHolder136.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281688) <> 0)
-            ProtectedSelfHolder040.Invoke(txtNarration, DayHolder.Call("", Holder045.Invoke(invoiceForm._remarkTextBox)))
+            ProtectedSelfHolder040.Invoke(txtNarration, DayHolder.Call("", Holder045.Invoke(invoiceForm.txtNarration)))
         Else
             ' When there is no narration, txtNarration is not cleared and keeps whatever text
             ' it had.
             ProtectedSelfHolder136.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281692) <> 0)
         End If
-        check = BoolConverter.Invoke(invoiceForm._dateInvoiceCheckBox)
+        check = BoolConverter.Invoke(invoiceForm.chkShowReceiptDate)
         If check Then
             ' The date value and its label are always switched together, so they never show
             ' one without the other.
