@@ -8,7 +8,7 @@ Partial Public Class frmInvoiceDetail
     ''' other invoices each accept a different set of edited columns. Any other column leaves the
     ''' row and the totals unchanged.
     ''' </summary>
-    Private Sub HandleCellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub HandleCellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles _dataGridView.CellEndEdit
         Try
             If blnFromPayReceItemRates Then
                 ' In rate-item mode only quantity and unit price edits go on.
@@ -249,7 +249,7 @@ RecalculateTotals()
         Catch ex As Exception
             ' A conversion error lands here, and RecalculateTotals is skipped. Any cells written
             ' before the error keep their new values.
-            Dim ret As DialogResult = MessageBox.Show(ex.Message, gstrMessage, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Dim ret As DialogResult = MessageBox.Show(ex.Message, Msg, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 

@@ -79,6 +79,83 @@ Namespace Global.Support
             Public Setting As String
             ''' <summary>Whether the receipts print the customer's previous balance.</summary>
             Public ShowPreviousDue As Boolean
+            ''' <summary>The back colour of a box that the invoice window locks, and the customer
+            ''' type whose prices the invoice window reads.</summary>
+            Public DisabledBackColor As Color
+            Public CWholeSale As Integer
+            ''' <summary>
+            ''' The names the invoice list and the invoice cover page read: the company whose records the
+            ''' list shows (Current, ProductCode) and the company's own details, which Product holds.
+            ''' </summary>
+            Public ReadOnly Property Current As Integer
+                Get
+                    Return MasterCompanyId
+                End Get
+            End Property
+
+            Public ReadOnly Property ProductCode As Integer
+                Get
+                    Return MasterCompanyId
+                End Get
+            End Property
+
+            Public ReadOnly Property CompanyCode As String
+                Get
+                    Return RecordStore.Product.TaxNumber
+                End Get
+            End Property
+
+            Public ReadOnly Property CompanyName As String
+                Get
+                    Return RecordStore.Product.CompanyName
+                End Get
+            End Property
+
+            Public ReadOnly Property Address As String
+                Get
+                    Return RecordStore.Product.Address
+                End Get
+            End Property
+
+            Public ReadOnly Property City As String
+                Get
+                    Return RecordStore.Product.City
+                End Get
+            End Property
+
+            Public ReadOnly Property Province As String
+                Get
+                    Return RecordStore.Product.Provincia
+                End Get
+            End Property
+
+            Public ReadOnly Property PostalCode As String
+                Get
+                    Return RecordStore.Product.PostalCode
+                End Get
+            End Property
+
+            Public ReadOnly Property Phone As String
+                Get
+                    Return RecordStore.Product.Phone
+                End Get
+            End Property
+
+            Public ReadOnly Property Fax As String
+                Get
+                    Return RecordStore.Product.Fax
+                End Get
+            End Property
+
+            Public ReadOnly Property Email As String
+                Get
+                    Return RecordStore.Product.Email
+                End Get
+            End Property
+            ''' <summary>Whether the quotations print the company's notes, its notification lines and the
+            ''' estimate note, and whether they print NotePrintDefault in place of the quotation's note.</summary>
+            Public PrintNotification, PrintAdditionalNotification, PrintEstimationNote, PrintNoteAuto As Boolean
+            Public NotePrintDefault As String
         End Structure
 
         Public Structure ReceiptRecord
@@ -176,6 +253,12 @@ Namespace Global.Support
             ''' </summary>
             Public Phone2, Fax2, Number, HouseNo, Building, Apartment, Sector, Municipality, Activity, CustomerName, BankAccount, TaxDetails, CaptionText, Extra1Text, Extra2Text, Note1Key, Note2Key, LegendText, AlternateContactLine, SecondLogoFile, RegistrationText As String
             Public ShowPhones, ShowPhoneLabels, UseTradeName, AltAddressFormat, IsForeign, IsHeadOffice, ShowAddress, ShowHeader1, ShowHeader2, ShowHeaderNote, ShowFooterNote, ShowCompanyName, ShowCashier, ShowPaid, ShowSecondLogo, PrintHeaderText, PrintFooterText, ShowExtra1, ShowExtra2, ShowNote1, ShowNote2, ShowLegend, ShowBankAccount As Boolean
+            ''' A new bill's days until due and its account, and the company's further address lines,
+            ''' second name and address layout that the printed bills show.
+            ''' </summary>
+            Public DefaultDueDays, DefaultAccountId As Integer
+            Public Address2, Address3, Address4, CompanyNameAlt As String
+            Public AltLayout As Boolean
             ''' <summary>
             ''' The settings row as DatabaseModule.LoadSettings reads it, one field per column in its order.
             ''' </summary>
@@ -211,6 +294,26 @@ Namespace Global.Support
             Public StampText As String
             Public ShowSlogan As Boolean
             Public ShowValidityDate As Boolean
+            ''' <summary>
+            ''' The invoice window's defaults for a new invoice: its number, customer, payment term,
+            ''' currency, place of supply, transport, delivery terms, notes, declaration, terms, credit
+            ''' days, bank and reverse charge.
+            ''' </summary>
+            Public NextInvoiceNo As Long
+            Public DefaultCustomerId, DefaultCreditDays, DefaultBankId As Integer
+            Public DefaultPayTerm, DefaultCurrency, DefaultPlaceOfSupply, DefaultTransportMode, DefaultTermsOfDelivery, DefaultNotes, DefaultDeclaration, DefaultTerms As String
+            Public DefaultReverseCharge As Boolean
+            ''' <summary>The company whose records the invoice list shows, as Defaults holds it.</summary>
+            Public ReadOnly Property CompanyCode As Integer
+                Get
+                    Return RecordStore.Defaults.MasterCompanyId
+                End Get
+            End Property
+            ''' The company's details that the A402 quotation prints besides those above: the dialling
+            ''' prefix before its phone and fax, the preposition before the city, the English address,
+            ''' phones and country, the certified e-mail, a second note and the two notification lines.
+            ''' </summary>
+            Public PhonePrefix, CityPreposition, PhoneEnglish, FaxEnglish, AddressEnglish, CityEnglish, CityPrepositionEnglish, CountryEnglish, CertifiedEmail, Notes2, NotificationLine1, NotificationLine2 As String
         End Structure
     End Module
 End Namespace
