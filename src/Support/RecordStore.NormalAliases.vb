@@ -10,6 +10,12 @@ Namespace Global.Support
                 End Get
             End Property
 
+            Public ReadOnly Property Country As String
+                Get
+                    Return Product.Country
+                End Get
+            End Property
+
             Public ReadOnly Property District As String
                 Get
                     Return Product.Area
