@@ -59,7 +59,7 @@ Partial Public Class arReceiptNormal2
         ps.Orientation = DataDynamics.ActiveReports.Document.PageOrientation.Default
         ' Any value outside 0 to 3 leaves the paper kind unchanged and the orientation at its
         ' default.
-        Select Case CInt(Support.ReportContext.ActiveDocument.Settings.rsTypePaper)
+        Select Case CInt(GlobalVariablesModule.gARSetup.rsTypePaper)
             Case 0
                 ps.PaperKind = System.Drawing.Printing.PaperKind.A5
             Case 1
@@ -97,6 +97,6 @@ Partial Public Class arReceiptNormal2
         Me.TxtDetail18.Text = ""
         Me.TxtDetail19.Text = ""
         ' Trim drops leading and trailing spaces from the configured caption.
-        Me.LblHeaderInvoice.Text = Trim(CStr(Support.ReportContext.ActiveDocument.Settings.rsHeaderInvoice))
+        Me.LblHeaderInvoice.Text = Trim(CStr(GlobalVariablesModule.gARSetup.rsHeaderInvoice))
     End Sub
 End Class

@@ -24,13 +24,4 @@ Partial Public Class arReceiptNormal2
             Return Common.gObjClass
         End Get
     End Property
-
-    ''' <summary>
-    ''' The receipt print settings (the report context's Settings).
-    ''' </summary>
-    Private ReadOnly Property gARSetup As Object
-        Get
-            Return Support.ReportContext.ActiveDocument.Settings
-        End Get
-    End Property
 End Class
