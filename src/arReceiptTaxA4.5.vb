@@ -7,16 +7,6 @@ Partial Public Class arReceiptTaxA4
     ''' </summary>
     Friend parEtat As New PrintSettings
 
-    ''' <summary>
-    ''' Runs the receipt for the invoice window and shows it on the window's print tab, from where
-    ''' it is printed.
-    ''' </summary>
-    Friend Sub RptSet(ByVal form As frmInvoiceDetail)
-        Me.Run()
-        form._viewerOne.Document = Me.Document
-        form._invoiceTabs.SelectedTab = form._printTabItem
-    End Sub
-
     Friend NotInheritable Class PrintSettings
         Friend SiretOrder As Integer
         Friend strBloc As String = ""
