@@ -1,3 +1,6 @@
+Imports EnumCompanyGop = BelriRia.Common.EnumGroupOfComapny
+Imports EnumGroupOfComapny_Common = BelriRia.Common.EnumGroupOfComapny
+
 Partial Public Class arReceiptNormal2
     Inherits DataDynamics.ActiveReports.ActiveReport
 
@@ -109,7 +112,7 @@ Partial Public Class arReceiptNormal2
             ' Within Company 0 the group test picks the rate field: outside this group an
             ' intra-state sale halves mIGSTtax, inside it mSGSTtax is printed unhalved on both
             ' lines.
-            If (Common.EnumGroupOfComapny.Warlock.ToString.IndexOf(Common.gObjClass.GroupEnumCompany.ToString) = -1) Then
+            If (EnumCompanyGop.Warlock.ToString.IndexOf(Common.gObjClass.GroupEnumCompany.ToString) = -1) Then
 
                 ' Any difference between the two billing states prints a single IGST line at the
                 ' full rate and blanks the second pair of labels.
@@ -476,7 +479,7 @@ Partial Public Class arReceiptNormal2
 
         ' Only for groups whose name appears inside OPG. In cash mode the cash amount is shown in
         ' words; in any other mode the cash labels are hidden.
-        If InStr(Common.EnumGroupOfComapny.OPG.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
+        If InStr(EnumGroupOfComapny_Common.OPG.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
             lblCash.Text = Common.gResourcesUI.GetString("PayCurrency") + ":"
             Select Case CurrentActiveReports.mPaymentMode.ToUpper
                 Case Common.gResourcesUI.GetString("Cash").ToUpper
