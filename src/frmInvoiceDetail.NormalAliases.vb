@@ -422,3 +422,30 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 End Class
+
+Namespace Global.Support
+Partial Friend NotInheritable Class ReportContext
+    Partial Friend NotInheritable Class OpenWindows
+        ''' <summary>
+        ''' The invoice window under the other names that those receipts read it by (see InvoiceDetail).
+        ''' </summary>
+        Friend ReadOnly Property InvoiceDetailForm As Global.BelriRia.frmInvoiceDetail
+            Get
+                Return InvoiceDetail
+            End Get
+        End Property
+
+        Friend ReadOnly Property FormInvoiceDetail As Global.BelriRia.frmInvoiceDetail
+            Get
+                Return InvoiceDetail
+            End Get
+        End Property
+
+        Friend ReadOnly Property Invoice As Global.BelriRia.frmInvoiceDetail
+            Get
+                Return InvoiceDetail
+            End Get
+        End Property
+    End Class
+End Class
+End Namespace
