@@ -83,75 +83,6 @@ Namespace Global.Support
             ''' type whose prices the invoice window reads.</summary>
             Public DisabledBackColor As Color
             Public CWholeSale As Integer
-            ''' <summary>
-            ''' The names the invoice list and the invoice cover page read: the company whose records the
-            ''' list shows (Current, ProductCode) and the company's own details, which Product holds.
-            ''' </summary>
-            Public ReadOnly Property Current As Integer
-                Get
-                    Return MasterCompanyId
-                End Get
-            End Property
-
-            Public ReadOnly Property ProductCode As Integer
-                Get
-                    Return MasterCompanyId
-                End Get
-            End Property
-
-            Public ReadOnly Property CompanyCode As String
-                Get
-                    Return RecordStore.Product.TaxNumber
-                End Get
-            End Property
-
-            Public ReadOnly Property CompanyName As String
-                Get
-                    Return RecordStore.Product.CompanyName
-                End Get
-            End Property
-
-            Public ReadOnly Property Address As String
-                Get
-                    Return RecordStore.Product.Address
-                End Get
-            End Property
-
-            Public ReadOnly Property City As String
-                Get
-                    Return RecordStore.Product.City
-                End Get
-            End Property
-
-            Public ReadOnly Property Province As String
-                Get
-                    Return RecordStore.Product.Provincia
-                End Get
-            End Property
-
-            Public ReadOnly Property PostalCode As String
-                Get
-                    Return RecordStore.Product.PostalCode
-                End Get
-            End Property
-
-            Public ReadOnly Property Phone As String
-                Get
-                    Return RecordStore.Product.Phone
-                End Get
-            End Property
-
-            Public ReadOnly Property Fax As String
-                Get
-                    Return RecordStore.Product.Fax
-                End Get
-            End Property
-
-            Public ReadOnly Property Email As String
-                Get
-                    Return RecordStore.Product.Email
-                End Get
-            End Property
             ''' <summary>Whether the quotations print the company's notes, its notification lines and the
             ''' estimate note, and whether they print NotePrintDefault in place of the quotation's note.</summary>
             Public PrintNotification, PrintAdditionalNotification, PrintEstimationNote, PrintNoteAuto As Boolean
@@ -303,12 +234,6 @@ Namespace Global.Support
             Public DefaultCustomerId, DefaultCreditDays, DefaultBankId As Integer
             Public DefaultPayTerm, DefaultCurrency, DefaultPlaceOfSupply, DefaultTransportMode, DefaultTermsOfDelivery, DefaultNotes, DefaultDeclaration, DefaultTerms As String
             Public DefaultReverseCharge As Boolean
-            ''' <summary>The company whose records the invoice list shows, as Defaults holds it.</summary>
-            Public ReadOnly Property CompanyCode As Integer
-                Get
-                    Return RecordStore.Defaults.MasterCompanyId
-                End Get
-            End Property
             ''' The company's details that the A402 quotation prints besides those above: the dialling
             ''' prefix before its phone and fax, the preposition before the city, the English address,
             ''' phones and country, the certified e-mail, a second note and the two notification lines.
