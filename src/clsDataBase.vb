@@ -98,6 +98,10 @@ Public Class clsDataBase
             Return CLng(DatabaseModule.Command.ExecuteScalar + 1)
         End If
     End Function
+    ''' <summary>RecordCount under the name the received list calls it by.</summary>
+    Public Function GetRowCount(ByVal Sql As String) As Long
+        Return RecordCount(Sql)
+    End Function
     Public Function RecordCount(ByVal Sql As String) As Long
         Try
             If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()

@@ -21,7 +21,7 @@ Partial Public Class frmReceivedMain
                 sqlParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(124196))
                 sqlParts(ResourceReader.ReadInt32(124200)) = DatabaseModule.SqlText
                 sqlParts(ResourceReader.ReadInt32(124204)) = StringTable2.GetString(246696)
-                sqlParts(ResourceReader.ReadInt32(124208)) = SelfHolder007.Call(RecordStore.Defaults.MasterCompanyId)
+                sqlParts(ResourceReader.ReadInt32(124208)) = SelfHolder007.Call(RecordStore.Defaults.CurrentId)
                 sqlParts(ResourceReader.ReadInt32(124212)) = StringTable2.GetString(246815)
                 sqlParts(ResourceReader.ReadInt32(124216)) = StringDateHelpers.FormatDateLong(DatabaseModule.StartTime)
                 sqlParts(ResourceReader.ReadInt32(124220)) = StringTable2.GetString(29784)
@@ -32,7 +32,7 @@ Partial Public Class frmReceivedMain
                 sqlParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(124232))
                 sqlParts(ResourceReader.ReadInt32(124236)) = DatabaseModule.SqlText
                 sqlParts(ResourceReader.ReadInt32(124240)) = StringTable2.GetString(246696)
-                sqlParts(ResourceReader.ReadInt32(124244)) = SelfHolder007.Call(RecordStore.Defaults.MasterCompanyId)
+                sqlParts(ResourceReader.ReadInt32(124244)) = SelfHolder007.Call(RecordStore.Defaults.CurrentId)
                 sqlParts(ResourceReader.ReadInt32(124248)) = StringTable2.GetString(246815)
                 sqlParts(ResourceReader.ReadInt32(124252)) = StringDateHelpers.FormatDateLong(DatabaseModule.StartTime)
                 sqlParts(ResourceReader.ReadInt32(124256)) = StringTable2.GetString(29784)
@@ -96,15 +96,15 @@ Partial Public Class frmReceivedMain
         SlotHolder062.Invoke(DatabaseModule.Command)
         ' The search text is cleared so that no earlier filter text stays in the box over the
         ' freshly loaded rows.
-        SlotHolder075.Invoke(FilterTB, "")
-        Dim result As Boolean = Holder043.Invoke(FilterTB)
-        ModuleHolder.Invoke(lblRecordCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
-        ' lblCountTail is placed from two values of lblRecordCount plus a stored offset. It has to be
+        SlotHolder075.Invoke(txtSearch, "")
+        Dim result As Boolean = Holder043.Invoke(txtSearch)
+        ModuleHolder.Invoke(lblRowCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
+        ' picRowCount is placed from two values of lblRowCount plus a stored offset. It has to be
         ' set after the label text, so that it follows the label's new size.
-        AddressHolder.Invoke(lblCountTail, CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(124332))
-        SlotHolder111.Invoke(QuailHolder.Invoke(GridView), ResourceReader.ReadInt32(124336) <> 0)
-        ExtraCharges.Invoke(EditItem, ResourceReader.ReadInt32(124340) <> 0)
-        ExtraCharges.Invoke(DeleteItem, ResourceReader.ReadInt32(124344) <> 0)
+        AddressHolder.Invoke(picRowCount, CompanyHolder.Invoke(lblRowCount) + InstanceHolder021.Invoke(lblRowCount) + ResourceReader.ReadInt32(124332))
+        SlotHolder111.Invoke(QuailHolder.Invoke(gridReceived), ResourceReader.ReadInt32(124336) <> 0)
+        ExtraCharges.Invoke(btnEdit, ResourceReader.ReadInt32(124340) <> 0)
+        ExtraCharges.Invoke(btnDelete, ResourceReader.ReadInt32(124344) <> 0)
         Return _receivedTable
     End Function
 

@@ -4,57 +4,57 @@ Partial Public Class frmReceivedMain
     Inherits Form
 
     ''' <summary>
-    ''' Rebinds FilterGridControl to a newly built received table and adds three group summaries. Nothing is
+    ''' Rebinds gcDetails to a newly built received table and adds three group summaries. Nothing is
     ''' changed when the database check matches its stored value.
     ''' </summary>
     Private Sub BuildGridSummaryOnConfirm(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyFilterBtn.Click
-        Dim confirmResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        Dim confirmResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.RebuildPrompt)
         Dim summary1, summary2, summary3 As DevExpress.XtraGrid.GridGroupSummaryItem
         ' The initialized flag becomes 1 or 0 so it can be compared with a stored integer. When
         ' they are equal, the whole rebuild is skipped.
         Dim skip As Boolean = If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(124348)
         If Not skip Then
-            GridBinder.Invoke(Me.FilterGridControl, BuildReceivedTable(CByte(ResourceReader.ReadInt32(124352))))
+            GridBinder.Invoke(Me.gcDetails, BuildReceivedTable(CByte(ResourceReader.ReadInt32(124352))))
             ' The name lookups below (CypressHolder) need the columns of the newly bound table, so
             ' this runs after binding.
             InitializeColumns()
             ' Leaves before any column setting or summary is applied. The grid stays bound, but
             ' has no summaries.
-            skip = PanelRegistry.Invoke(Me.GridView) = ResourceReader.ReadInt32(124356)
+            skip = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124356)
             If skip Then
                 Exit Sub
             End If
-            GridRefresher.Invoke(Me.GridView)
-            CostCenters.Invoke(QuantityRounder.Invoke(Me.GridView))
-            Holder112.Invoke(DepartmentHolder.Invoke(Me.GridView), ResourceReader.ReadInt32(124360) <> 0)
+            GridRefresher.Invoke(Me.gvDetails)
+            CostCenters.Invoke(QuantityRounder.Invoke(Me.gvDetails))
+            Holder112.Invoke(DepartmentHolder.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124360) <> 0)
             ' Each column setting looks the column up again by name. Renaming a field means
             ' changing every lookup of that name.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.GridView), StringTable2.GetString(232424)), ResourceReader.ReadInt32(124364))
-            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.GridView), StringTable2.GetString(232424)), ResourceReader.ReadInt32(124368) <> 0)
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.GridView), StringTable2.GetString(235996)), ResourceReader.ReadInt32(124372))
-            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.GridView), StringTable2.GetString(235996)), ResourceReader.ReadInt32(124376) <> 0)
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(232424)), ResourceReader.ReadInt32(124364))
+            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(232424)), ResourceReader.ReadInt32(124368) <> 0)
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(235996)), ResourceReader.ReadInt32(124372))
+            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(235996)), ResourceReader.ReadInt32(124376) <> 0)
 
             ' Each summary follows the same order: create, set the field name, configure, then add
             ' to the view's summary collection.
             summary1 = Holder120.Run()
             Holder084.Invoke(summary1, StringTable2.GetString(235996))
-            Dim summaryIndex1 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.GridView), summary1)
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(Me.GridView), CType(ResourceReader.ReadInt32(124380), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
+            Dim summaryIndex1 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary1)
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124380), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             summary2 = Holder120.Run()
             Holder084.Invoke(summary2, StringTable2.GetString(137844))
             SummaryTypeSetter.Invoke(summary2, CType(ResourceReader.ReadInt32(124384), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(summary2, StringTable2.GetString(139273))
             ' Attaches the summary to the grid column that has the same field name.
-            QuarryHolder.Invoke(summary2, CypressHolder.Invoke(UnitHolder.Invoke(Me.GridView), StringTable2.GetString(137844)))
-            Dim summaryIndex2 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.GridView), summary2)
+            QuarryHolder.Invoke(summary2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(137844)))
+            Dim summaryIndex2 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary2)
 
             summary3 = Holder120.Run()
             Holder084.Invoke(summary3, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(summary3, CType(ResourceReader.ReadInt32(124388), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(summary3, StringTable2.GetString(139318))
-            QuarryHolder.Invoke(summary3, CypressHolder.Invoke(UnitHolder.Invoke(Me.GridView), StringTable2.GetString(18436)))
-            Dim summaryIndex3 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.GridView), summary3)
+            QuarryHolder.Invoke(summary3, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(18436)))
+            Dim summaryIndex3 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary3)
         End If
     End Sub
 
@@ -62,13 +62,13 @@ Partial Public Class frmReceivedMain
         Dim saveDialog As SaveFileDialog
         ' The whole export is skipped when the view check equals the stored value. The
         ' ExtraCharges calls are skipped with it.
-        Dim skip As Boolean = PanelRegistry.Invoke(Me.GridView) = ResourceReader.ReadInt32(124392)
+        Dim skip As Boolean = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124392)
         If Not skip Then
             Try
                 saveDialog = SelfHolder002.Run()
-                ExtraCharges.Invoke(Me.FilterIncludeGroupBox, ResourceReader.ReadInt32(124396) <> 0)
+                ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124396) <> 0)
                 ' The dialog filter depends on whether the view value is below a stored threshold.
-                skip = PanelRegistry.Invoke(Me.GridView) < ResourceReader.ReadInt32(124400)
+                skip = PanelRegistry.Invoke(Me.gvDetails) < ResourceReader.ReadInt32(124400)
                 If skip Then
                     ReorderRules.Invoke(saveDialog, StringTable2.GetString(33764))
                 Else
@@ -83,11 +83,11 @@ Partial Public Class frmReceivedMain
                 skip = CInt(BranchHolder.Invoke(saveDialog)) = ResourceReader.ReadInt32(124408)
                 If skip Then
                     ' The answer to this prompt chooses which writer (Holder107 or ReceiptHolder2)
-                    ' exports FilterGridControl to the chosen path.
+                    ' exports gcDetails to the chosen path.
                     If SlotHolder106.Run(Formatter.Run(AuditHolder.Invoke(saveDialog), ResourceReader.ReadInt32(124412)), StringTable2.GetString(33918), ResourceReader.ReadInt32(124416) <> 0) = ResourceReader.ReadInt32(124420) Then
-                        Holder107.Invoke(Me.FilterGridControl, AuditHolder.Invoke(saveDialog))
+                        Holder107.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
                     Else
-                        ReceiptHolder2.Invoke(Me.FilterGridControl, AuditHolder.Invoke(saveDialog))
+                        ReceiptHolder2.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
                     End If
                     ' Opens the file just written, using the path taken from the dialog.
                     Dim openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
@@ -98,7 +98,7 @@ Partial Public Class frmReceivedMain
                 Dim errorResult As DialogResult = SelfHolder112.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             ' This call is outside the Try, so it runs whether the export succeeded or threw.
-            ExtraCharges.Invoke(Me.FilterIncludeGroupBox, ResourceReader.ReadInt32(124432) <> 0)
+            ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124432) <> 0)
         End If
     End Sub
 
@@ -106,9 +106,9 @@ Partial Public Class frmReceivedMain
         Dim saveDialog As SaveFileDialog
         Dim printLink As DevExpress.XtraPrinting.PrintableComponentLink
         Dim printSystem As DevExpress.XtraPrinting.PrintingSystem
-        Dim skip As Boolean = PanelRegistry.Invoke(Me.GridView) = ResourceReader.ReadInt32(124436)
+        Dim skip As Boolean = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124436)
         If Not skip Then
-            ExtraCharges.Invoke(Me.FilterIncludeGroupBox, ResourceReader.ReadInt32(124440) <> 0)
+            ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124440) <> 0)
             saveDialog = SelfHolder002.Run()
             ReorderRules.Invoke(saveDialog, StringTable2.GetString(33925))
             ProtectedSelfHolder053.Invoke(saveDialog, StringTable2.GetString(33968))
@@ -118,32 +118,32 @@ Partial Public Class frmReceivedMain
             skip = CInt(BranchHolder.Invoke(saveDialog)) = ResourceReader.ReadInt32(124448)
             If skip Then
                 ' The view setting is applied before the printing system is created.
-                InstanceHolder120.Invoke(ControlAccessor.Invoke(Me.GridView), ResourceReader.ReadInt32(124452) <> 0)
+                InstanceHolder120.Invoke(ControlAccessor.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124452) <> 0)
                 printSystem = SelfHolder093.Run()
                 printLink = ListItemFactory.Run(printSystem)
-                ' FilterGridControl is attached to the link before SlotHolder121 and the export call use
+                ' gcDetails is attached to the link before SlotHolder121 and the export call use
                 ' it.
-                BellHolder.Invoke(printLink, Me.FilterGridControl)
+                BellHolder.Invoke(printLink, Me.gcDetails)
                 SlotHolder121.Invoke(printLink)
                 ProtectedSelfHolder071.Invoke(Holder1252.Invoke(printLink), AuditHolder.Invoke(saveDialog))
                 Dim openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
             End If
-            ExtraCharges.Invoke(Me.FilterIncludeGroupBox, ResourceReader.ReadInt32(124456) <> 0)
+            ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124456) <> 0)
         End If
     End Sub
 
     Private Sub AddReceivedGroupSummaries(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyFilterItem.Click
-        Dim confirmResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        Dim confirmResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SummaryPrompt)
         ' Uses the same 1/0 comparison as BuildGridSummaryOnConfirm. This table is built with
         ' AppFlags.CurrentMode as well.
         If Not (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(124460)) Then
-            GridBinder.Invoke(Me.FilterGridControl, BuildReceivedTable(CByte(ResourceReader.ReadInt32(124464)), AppFlags.CurrentMode))
+            GridBinder.Invoke(Me.gcDetails, BuildReceivedTable(CByte(ResourceReader.ReadInt32(124464)), AppFlags.CurrentMode))
             ConfigureGridColumns2()
             Holder076.Invoke(Me)
-            GridRefresher.Invoke(Me.GridView)
-            CostCenters.Invoke(QuantityRounder.Invoke(Me.GridView))
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.GridView), StringTable2.GetString(11681)), ResourceReader.ReadInt32(124468))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(Me.GridView), CType(ResourceReader.ReadInt32(124472), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
+            GridRefresher.Invoke(Me.gvDetails)
+            CostCenters.Invoke(QuantityRounder.Invoke(Me.gvDetails))
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(11681)), ResourceReader.ReadInt32(124468))
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124472), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             ' This summary is added without a column link; only the second one is tied to a
             ' column.
@@ -151,14 +151,14 @@ Partial Public Class frmReceivedMain
             Holder084.Invoke(gridsum1, StringTable2.GetString(235996))
             SummaryTypeSetter.Invoke(gridsum1, CType(ResourceReader.ReadInt32(124476), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(gridsum1, StringTable2.GetString(31885))
-            Dim summaryIndex1 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.GridView), gridsum1)
+            Dim summaryIndex1 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum1)
 
             Dim gridsum2 As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Run()
             Holder084.Invoke(gridsum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(gridsum2, CType(ResourceReader.ReadInt32(124480), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(gridsum2, StringTable2.GetString(31930))
-            QuarryHolder.Invoke(gridsum2, CypressHolder.Invoke(UnitHolder.Invoke(Me.GridView), StringTable2.GetString(27584)))
-            Dim summaryIndex2 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.GridView), gridsum2)
+            QuarryHolder.Invoke(gridsum2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(27584)))
+            Dim summaryIndex2 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum2)
         End If
     End Sub
 

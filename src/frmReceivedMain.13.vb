@@ -76,15 +76,15 @@ Partial Public Class frmReceivedMain
         ' The reader is released before the command it came from.
         ReaderCloser.Invoke(DatabaseModule.Reader)
         SlotHolder062.Invoke(DatabaseModule.Command)
-        SlotHolder075.Invoke(FilterTB, "")
-        Holder043.Invoke(FilterTB)
-        ModuleHolder.Invoke(lblRecordCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
-        ' Placed from two measurements of lblRecordCount plus a fixed offset, so it must run after
+        SlotHolder075.Invoke(txtSearch, "")
+        Holder043.Invoke(txtSearch)
+        ModuleHolder.Invoke(lblCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
+        ' Placed from two measurements of lblCount plus a fixed offset, so it must run after
         ' the count text is set on the line above.
-        AddressHolder.Invoke(lblCountTail, CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(124596))
-        SlotHolder111.Invoke(QuailHolder.Invoke(GridView), ResourceReader.ReadInt32(124600) <> 0)
-        ExtraCharges.Invoke(EditItem, ResourceReader.ReadInt32(124604) <> 0)
-        ExtraCharges.Invoke(DeleteItem, ResourceReader.ReadInt32(124608) <> 0)
+        AddressHolder.Invoke(lblBesideCount, CompanyHolder.Invoke(lblCount) + InstanceHolder021.Invoke(lblCount) + ResourceReader.ReadInt32(124596))
+        SlotHolder111.Invoke(QuailHolder.Invoke(grdReceived), ResourceReader.ReadInt32(124600) <> 0)
+        ExtraCharges.Invoke(ctlFirstOption, ResourceReader.ReadInt32(124604) <> 0)
+        ExtraCharges.Invoke(ctlSecondOption, ResourceReader.ReadInt32(124608) <> 0)
         ' The returned table is the same instance kept in _receivedTable.
         Return _receivedTable
     End Function

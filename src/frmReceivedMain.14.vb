@@ -12,35 +12,35 @@ Partial Public Class frmReceivedMain
 
         Dim Col As New GridColumn
         ' Clearing first keeps repeated calls from adding the columns twice.
-        GridView.Columns.Clear()
+        GV_Received.Columns.Clear()
 
         ' The id column is kept but hidden so HandleSaveRequest can read the focused row's id.
-        Col = GridView.Columns.AddVisible(FLD_RECEIVED_ID)
+        Col = GV_Received.Columns.AddVisible(FLD_RECEIVED_ID)
         Col.Caption = FLD_RECEIVED_ID
         Col.UnboundType = DevExpress.Data.UnboundColumnType.Integer
-        Dim q As Integer = GridView.Columns.IndexOf(Col)
+        Dim q As Integer = GV_Received.Columns.IndexOf(Col)
         Col.Visible = False
 
-        Col = GridView.Columns.AddVisible(FLD_COMPANY)
+        Col = GV_Received.Columns.AddVisible(FLD_COMPANY)
         Col.Name = FLD_COMPANY
         Col.Caption = "Customer"
         Col.UnboundType = DevExpress.Data.UnboundColumnType.String
         Col.Visible = True
 
-        Col = GridView.Columns.AddVisible(FLD_STATUS)
+        Col = GV_Received.Columns.AddVisible(FLD_STATUS)
         Col.Caption = "Status"
         Col.UnboundType = DevExpress.Data.UnboundColumnType.Boolean
         Col.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Center
         Col.AppearanceHeader.TextOptions.HAlignment = HorzAlignment.Center
         Col.Visible = True
 
-        Col = GridView.Columns.AddVisible(FLD_PRODUCT_NAME)
+        Col = GV_Received.Columns.AddVisible(FLD_PRODUCT_NAME)
         Col.Name = FLD_PRODUCT_NAME
         Col.Caption = "Product"
         Col.UnboundType = DevExpress.Data.UnboundColumnType.String
         Col.Visible = True
 
-        Col = GridView.Columns.AddVisible(FLD_RECEIVEDDATE)
+        Col = GV_Received.Columns.AddVisible(FLD_RECEIVEDDATE)
         With Col
             .Caption = "Received Date"
             .UnboundType = DevExpress.Data.UnboundColumnType.DateTime
@@ -51,7 +51,7 @@ Partial Public Class frmReceivedMain
             Col.Visible = True
         End With
 
-        With DirectCast(FilterGridControl.MainView, GridView)
+        With DirectCast(GC_Received.MainView, GridView)
             ' Keeps binding a data source from adding columns beyond the five set up here.
             .OptionsBehavior.AutoPopulateColumns = False
             .OptionsView.ShowGroupPanel = False
@@ -59,7 +59,7 @@ Partial Public Class frmReceivedMain
             .OptionsSelection.EnableAppearanceHideSelection = False
         End With
 
-        With GridView
+        With GV_Received
             ' Status is Boolean, so rows with False sort before rows with True.
             .Columns(FLD_STATUS).SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
             .IndicatorWidth = 40
@@ -81,9 +81,9 @@ Partial Public Class frmReceivedMain
     Private Sub HandleSaveRequest(sender As Object, e As EventArgs)
         Dim ReceivedId As Long
         ' An empty grid has no focused row to read, so the request is ignored.
-        If TryCast(FilterGridControl.FocusedView, GridView).RowCount = 0 Then
+        If TryCast(GC_Received.FocusedView, GridView).RowCount = 0 Then
         Else
-            ReceivedId = CLng(GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(FLD_RECEIVED_ID)))
+            ReceivedId = CLng(GV_Received.GetRowCellValue(GV_Received.FocusedRowHandle, GV_Received.Columns(FLD_RECEIVED_ID)))
             ' Only a positive id starts a new entry; zero or a negative id returns without a
             ' message.
             If IsNothing(ReceivedId) Or (ReceivedId > 0) = False Then
@@ -93,17 +93,17 @@ Partial Public Class frmReceivedMain
             If AppFlags.IsQuietMode Then
                 DatabaseModule.SqlText = "SELECT COUNT(*) FROM Received WHERE Locked = 1"
                 ' Stops before any flag changes, so a refused request leaves the state untouched.
-                If _database.RecordCount(DatabaseModule.SqlText) > 0 Then
+                If _database.GetRowCount(DatabaseModule.SqlText) > 0 Then
                     Dim Result As DialogResult = MessageBox.Show("The received entry cannot be added at this time.", "Received", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
             End If
-            ' These flags are set before DisplayEditForm is called, so they already hold these values
+            ' These flags are set before LoadNewRow is called, so they already hold these values
             ' while it runs.
             DatabaseModule.IsDataLoaded = False
             AppFlags.IsReceiveForm = True
             DatabaseModule.IsSaved = False
-            DisplayEditForm()
+            LoadNewRow()
         End If
     End Sub
 

@@ -13,33 +13,33 @@ Partial Public Class frmReceivedMain
     ''' </summary>
     Public Sub GroupProductSale()
 
-        Me.GridView.RefreshData()
-        Me.GridView.GroupSummary.Clear()
+        Me.grdViewProducts.RefreshData()
+        Me.grdViewProducts.GroupSummary.Clear()
         ' Any nonzero value shows the footer; zero hides it.
-        Me.GridView.OptionsView.ShowFooter = ResourceReader.ReadInt32(125320) <> 0
-        Me.GridView.OptionsView.GroupFooterShowMode = CType(ResourceReader.ReadInt32(125324), GroupFooterShowMode)
+        Me.grdViewProducts.OptionsView.ShowFooter = ResourceReader.ReadInt32(125320) <> 0
+        Me.grdViewProducts.OptionsView.GroupFooterShowMode = CType(ResourceReader.ReadInt32(125324), GroupFooterShowMode)
 
         Dim columnNoBuy As GridColumn
         Dim columnNoMaam As GridColumn = New GridColumn
         ' If the view has no column with this field name, this lookup yields Nothing and the next
         ' line throws.
-        columnNoMaam = Me.GridView.Columns(StringTable2.GetString(18436))
+        columnNoMaam = Me.grdViewProducts.Columns(StringTable2.GetString(18436))
         columnNoMaam.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(125328), SummaryItemType)
         columnNoMaam.SummaryItem.DisplayFormat = StringTable2.GetString(31600)
         ' Uses the same field name as the column lookup above, so both totals cover one field.
-        Dim sumNoMaam As GridGroupSummaryItem = Me.GridView.GroupSummary.Add(CType(ResourceReader.ReadInt32(125332), SummaryItemType), StringTable2.GetString(18436))
+        Dim sumNoMaam As GridGroupSummaryItem = Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125332), SummaryItemType), StringTable2.GetString(18436))
 
         columnNoBuy = New GridColumn
-        columnNoBuy = Me.GridView.Columns(StringTable2.GetString(27700))
+        columnNoBuy = Me.grdViewProducts.Columns(StringTable2.GetString(27700))
         columnNoBuy.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(125336), SummaryItemType)
         columnNoBuy.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
-        Dim sumNoBuy As GridGroupSummaryItem = Me.GridView.GroupSummary.Add(CType(ResourceReader.ReadInt32(125340), SummaryItemType), StringTable2.GetString(27700))
+        Dim sumNoBuy As GridGroupSummaryItem = Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125340), SummaryItemType), StringTable2.GetString(27700))
 
         Dim columnOther As GridColumn = New GridColumn
-        columnOther = Me.GridView.Columns(StringTable2.GetString(235954))
+        columnOther = Me.grdViewProducts.Columns(StringTable2.GetString(235954))
         columnOther.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(125344), SummaryItemType)
         columnOther.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        Dim sumOther As GridGroupSummaryItem = Me.GridView.GroupSummary.Add(CType(ResourceReader.ReadInt32(125348), SummaryItemType), StringTable2.GetString(235954))
+        Dim sumOther As GridGroupSummaryItem = Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125348), SummaryItemType), StringTable2.GetString(235954))
 
     End Sub
 

@@ -17,9 +17,9 @@ Partial Public Class frmReceivedMain
         If (isActive = False Or isChangeName Or isChangeCodeCust) Then 'hỗ trợ chức năng chuyển nhóm ncc
             ' The product filter applies only when the box is ticked and the product text is not
             ' blank; otherwise the search uses the dates alone.
-            SearchByCode(FilterStartDateTimePicker.Value, FilterEndDateTimePicker.Value, ApplicationCheckBox.Checked And (Trim(FilterTB.Text) <> ""))
+            SearchByCode(DateBeginPicker.Value, DateEndPicker.Value, SearchProductCheckBox.Checked And (Trim(txtProduct.Text) <> ""))
             LoadReceivedFirst()
-            GroupAllData()
+            LoadInventoryData()
         End If
         ' These flags are cleared after every call, so the next call skips the reload until one of
         ' them is set again.
@@ -31,7 +31,7 @@ Partial Public Class frmReceivedMain
 
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Global.Support.SlotHolder062.Attach(Me)
-        Support.XericHolder.Invoke(Me)
+        CloseOtherForm(Me)
     End Sub
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
@@ -39,19 +39,19 @@ Partial Public Class frmReceivedMain
         Dim KeyPress As Keys = CType(e.KeyData, Keys)
         Select Case KeyPress
             Case Keys.F1
-                FilterTB.Focus()
+                txtProduct.Focus()
             Case Keys.F2
-                FindBarcodeProduct(FilterTB, e)
+                FindBarcodeProduct(txtProduct, e)
             Case Keys.F3
-                btnEdit_Click(FilterTB, e)
+                LoadFromSale(txtProduct, e)
             Case Keys.F4
-                btnCreate_Click(Nothing, e)
+                cmdAddProcess_Click(Nothing, e)
             Case Keys.F5
-                btnRefresh_Click(Nothing, Nothing)
+                LoadReceivedGrid(Nothing, Nothing)
             Case Keys.F11
-                SaveReceivedRecord(Nothing, Nothing)
+                btnSave_Click(Nothing, Nothing)
             Case Keys.F9
-                ConfirmClose(Nothing, Nothing)
+                cmdCloseForm_Click(Nothing, Nothing)
         End Select
     End Sub
 
@@ -61,14 +61,14 @@ Partial Public Class frmReceivedMain
         cDonVi.Items.Add(SP_DON_VI_SUB_STRING.Trim)
         Init_ComboBox()
         ' The grids are set up before any data is loaded into them.
-        InitializeReceivedGrid()
-        Initialize()
-        ConfigureGridColumns()
-        SearchByCode(FilterStartDateTimePicker.Value, FilterEndDateTimePicker.Value, ApplicationCheckBox.Checked And (Trim(FilterTB.Text) <> "")) 'mặc định tìm kiếm theo ngày
+        Init_Data_Grid_Detail_Sale()
+        Init_Data_Grid_Sale()
+        LoadDataGirdReceive()
+        SearchByCode(DateBeginPicker.Value, DateEndPicker.Value, SearchProductCheckBox.Checked And (Trim(txtProduct.Text) <> "")) 'mặc định tìm kiếm theo ngày
         LoadReceivedFirst()
-        GroupAllData()
+        LoadInventoryData()
         SetEditData(ButtonEdit)
-        cboUser.Text = Support.DatabaseModule.UserName
+        cboUser.Text = LOGIN_USER_NAME
         cNhomNCC.Text = ""
         Me.Cursor = Cursors.Arrow 'Change mouse cursor
     End Sub

@@ -15,22 +15,22 @@ Partial Public Class frmReceivedMain
 
         ' The header check box below only works with MultiSelect on and CheckBoxRowSelect mode,
         ' which adds the check-box column for choosing rows.
-        GridView.OptionsSelection.MultiSelect = True
-        GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
-        GridView.OptionsSelection.ShowCheckBoxSelectorInColumnHeader = DefaultBoolean.True
+        grdViewReceivedOrders.OptionsSelection.MultiSelect = True
+        grdViewReceivedOrders.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
+        grdViewReceivedOrders.OptionsSelection.ShowCheckBoxSelectorInColumnHeader = DefaultBoolean.True
 
         Dim col As New GridColumn
         ' Clearing first stops a second call from adding duplicate columns. Columns then appear in
         ' the order they are added below.
-        GridView.Columns.Clear()
+        grdViewReceivedOrders.Columns.Clear()
 
-        col = GridView.Columns.AddField("OrderID")                 ' رقم الأمر
+        col = grdViewReceivedOrders.Columns.AddField("OrderID")                 ' رقم الأمر
         col.Caption = "OrderID"
         col.UnboundType = UnboundColumnType.Integer
-        Dim iOrderIndex As Integer = GridView.Columns.IndexOf(col)
+        Dim iOrderIndex As Integer = grdViewReceivedOrders.Columns.IndexOf(col)
         col.Visible = True
 
-        col = GridView.Columns.AddField("OrderDate")               ' تاريخ الأمر
+        col = grdViewReceivedOrders.Columns.AddField("OrderDate")               ' تاريخ الأمر
         col.Name = "OrderDate"
         ' Captions are read from HEADERS by position, so reordering that table changes these
         ' titles.
@@ -38,19 +38,19 @@ Partial Public Class frmReceivedMain
         col.UnboundType = UnboundColumnType.DateTime
         col.Visible = True
 
-        col = GridView.Columns.AddField("StoreID")
+        col = grdViewReceivedOrders.Columns.AddField("StoreID")
         col.Name = "StoreID"
         col.Caption = HEADERS(171)
         col.UnboundType = UnboundColumnType.Integer
         col.Visible = True
 
-        col = GridView.Columns.AddField("VendorRef")
+        col = grdViewReceivedOrders.Columns.AddField("VendorRef")
         col.Caption = "VendorRef"
         col.Caption = HEADERS(178)
         col.UnboundType = UnboundColumnType.String
         col.Visible = True
 
-        col = GridView.Columns.AddField("ItemsCount")
+        col = grdViewReceivedOrders.Columns.AddField("ItemsCount")
         With col
             .Caption = HEADERS(328)
             .UnboundType = UnboundColumnType.Integer
@@ -60,11 +60,11 @@ Partial Public Class frmReceivedMain
             .DisplayFormat.FormatString = NumericFormat_glbl(0)
             .AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
             .AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
-            Dim iItemsIndex As Integer = GridView.Columns.IndexOf(col)
+            Dim iItemsIndex As Integer = grdViewReceivedOrders.Columns.IndexOf(col)
             col.Visible = True
         End With
 
-        col = GridView.Columns.AddField("TotalValue")
+        col = grdViewReceivedOrders.Columns.AddField("TotalValue")
         With col
             .Caption = HEADERS(64)
             .UnboundType = UnboundColumnType.Decimal
@@ -72,11 +72,11 @@ Partial Public Class frmReceivedMain
             .DisplayFormat.FormatString = NumericFormat_glbl(0)
             .AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
             .AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
-            Dim iTotalIndex As Integer = GridView.Columns.IndexOf(col)
+            Dim iTotalIndex As Integer = grdViewReceivedOrders.Columns.IndexOf(col)
             col.Visible = True
         End With
 
-        col = GridView.Columns.AddField("TransportFees")
+        col = grdViewReceivedOrders.Columns.AddField("TransportFees")
         With col
             .Caption = HEADERS(17)
             .UnboundType = UnboundColumnType.Decimal
@@ -87,7 +87,7 @@ Partial Public Class frmReceivedMain
             col.Visible = True
         End With
 
-        col = GridView.Columns.AddField("ReceiveDate")
+        col = grdViewReceivedOrders.Columns.AddField("ReceiveDate")
         col.Caption = HEADERS(20)
         col.UnboundType = UnboundColumnType.DateTime
         col.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
@@ -95,7 +95,7 @@ Partial Public Class frmReceivedMain
         col.Visible = True
 
         ' DirectCast throws if MainView is not a GridView.
-        Dim oView As GridView = DirectCast(FilterGridControl.MainView, GridView)
+        Dim oView As GridView = DirectCast(grdReceivedOrders.MainView, GridView)
         With oView
             .OptionsBehavior.Editable = False                           ' خلية للقراءة فقط
             ' With auto width off, columns keep their own widths and the grid scrolls sideways
@@ -105,7 +105,7 @@ Partial Public Class frmReceivedMain
             .OptionsCustomization.AllowSort = True
         End With
 
-        With GridView
+        With grdViewReceivedOrders
             ' The lookup is by field name, so ReceiveDate must stay among the columns added above.
             ' The newest receipts are listed first.
             .Columns("ReceiveDate").SortOrder = ColumnSortOrder.Descending

@@ -17,9 +17,9 @@ Partial Public Class frmReceivedMain
 
         Select Case mode
             Case 0
-                SqlText = SqlText & StringTable2.GetString(246696) & CStr(RecordStore.Defaults.MasterCompanyId) & StringTable2.GetString(246815) & StringDateHelpers.FormatDateLong(StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(EndTime) & StringTable2.GetString(246916)
+                SqlText = SqlText & StringTable2.GetString(246696) & CStr(RecordStore.Product.CompanyId) & StringTable2.GetString(246815) & StringDateHelpers.FormatDateLong(StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(EndTime) & StringTable2.GetString(246916)
             Case 1
-                SqlText = SqlText & StringTable2.GetString(246696) & CStr(RecordStore.Defaults.MasterCompanyId) & StringTable2.GetString(246815) & StringDateHelpers.FormatDateLong(StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(EndTime) & StringTable2.GetString(247001)
+                SqlText = SqlText & StringTable2.GetString(246696) & CStr(RecordStore.Product.CompanyId) & StringTable2.GetString(246815) & StringDateHelpers.FormatDateLong(StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(EndTime) & StringTable2.GetString(247001)
         End Select
 
         Try
@@ -60,10 +60,10 @@ Partial Public Class frmReceivedMain
                 count = count + 1
             End While
 
-            lblRecordCount.Text = StringTable2.GetString(29531) & count & StringTable2.GetString(29550)
-            ' Keeps lblCountTail 6 pixels to the right of lblRecordCount, whose width changes with the new
+            lblCount.Text = StringTable2.GetString(29531) & count & StringTable2.GetString(29550)
+            ' Keeps lblRecords 6 pixels to the right of lblCount, whose width changes with the new
             ' text.
-            lblCountTail.Left = lblRecordCount.Left + lblRecordCount.Width + 6
+            lblRecords.Left = lblCount.Left + lblCount.Width + 6
             Reader.Close()
             Command.Dispose()
         Catch ex As Exception
@@ -71,36 +71,36 @@ Partial Public Class frmReceivedMain
         End Try
 
         ' This reset runs even when the load failed.
-        FilterTB.Text = ""
-        FilterTB.Focus()
-        GridView.OptionsBehavior.Editable = False
-        EditItem.Enabled = False
-        DeleteItem.Enabled = False
+        txtSearch.Text = ""
+        txtSearch.Focus()
+        grdViewTotal.OptionsBehavior.Editable = False
+        btnEdit.Enabled = False
+        btnDelete.Enabled = False
         Return _receivedTable
     End Function
 
 
     Public Sub GroupAllData()
-        GridView.ExpandAllGroups()
+        grdViewTotal.ExpandAllGroups()
         ' Clearing first keeps repeated calls from adding the same group summaries again.
-        GridView.GroupSummary.Clear()
-        GridView.OptionsView.ShowGroupedColumns = False
-        GridView.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
+        grdViewTotal.GroupSummary.Clear()
+        grdViewTotal.OptionsView.ShowGroupedColumns = False
+        grdViewTotal.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
 
         Dim colAmount As New GridColumn
         ' The grid column is found by the field name of the amount column built in
         ' LoadReceivedData.
-        colAmount = GridView.Columns(StringTable2.GetString(27584))
+        colAmount = grdViewTotal.Columns(StringTable2.GetString(27584))
         colAmount.SummaryItem.SummaryType = SummaryItemType.Sum
         colAmount.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
-        GridView.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(27584))
+        grdViewTotal.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(27584))
 
         Dim colNumber As New GridColumn
         ' The count is taken over the column added third in LoadReceivedData.
-        colNumber = GridView.Columns(StringTable2.GetString(235954))
+        colNumber = grdViewTotal.Columns(StringTable2.GetString(235954))
         colNumber.SummaryItem.SummaryType = SummaryItemType.Count
         colNumber.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        GridView.GroupSummary.Add(SummaryItemType.Count, StringTable2.GetString(235954))
+        grdViewTotal.GroupSummary.Add(SummaryItemType.Count, StringTable2.GetString(235954))
     End Sub
 
 End Class

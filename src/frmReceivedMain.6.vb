@@ -1,3 +1,4 @@
+Imports Support
 Imports BelriRia.DataSources
 Imports BelriRia.Help
 Imports BelriRia.Inventory
@@ -20,7 +21,7 @@ Partial Public Class frmReceivedMain
     ''' </summary>
     Public Sub GroupAllDataProduct()
 
-        Dim view As GridView = GridView
+        Dim view As GridView = GridView1
         ' Group summaries are cleared first so repeated calls, or switching from the tax view, do
         ' not stack duplicate subtotals.
         view.GroupSummary.Clear()
@@ -80,7 +81,7 @@ Partial Public Class frmReceivedMain
     ''' </summary>
     Public Sub GroupAllDataTax()
 
-        Dim view As GridView = GridView
+        Dim view As GridView = GridView1
         ' Clearing here also removes any subtotals left by the product view.
         view.GroupSummary.Clear()
         Dim Col As GridColumn
@@ -162,12 +163,12 @@ Partial Public Class frmReceivedMain
 
     Private Sub DisplayEditForm()
         'Fetches the number of Form Editing instances
-        Dim HowMany = (From f As Form In Application.OpenForms Where TypeOf f Is frmReceivedDetail Select f).Count
+        Dim HowMany = (From f As Form In FetchMyOpenForms() Where TypeOf f Is frmReceivedDetail Select f).Count
         If HowMany > 0 Then
             ' Only one detail form is expected at a time. The open one is reused and only its
             ' ReadOnly state changes, so its caption keeps the text it was given when first
             ' created.
-            Dim ObjfrmEdit = (From f As Form In Application.OpenForms Where TypeOf f Is frmReceivedDetail Select CType(f, frmReceivedDetail)).SingleOrDefault
+            Dim ObjfrmEdit = (From f As Form In FetchMyOpenForms() Where TypeOf f Is frmReceivedDetail Select CType(f, frmReceivedDetail)).SingleOrDefault
             ' ReadOnly is always the inverse of IsUpdate, so callers must set IsUpdate before
             ' calling this.
             ObjfrmEdit.ReadOnly = IIf(IsUpdate = True, False, True) : Exit Sub
@@ -203,11 +204,11 @@ Partial Public Class frmReceivedMain
             ' chkTaxView picks which table and grid setup are loaded. The data source is replaced
             ' before the grid is initialized.
             If chkTaxView.Checked = True Then
-                FilterGridControl.DataSource = BuildReceivedTable(False, 0)
-                ConfigureGridColumns2()
+                GridControl1.DataSource = BuildReceivedTable2(False, 0)
+                InitializeReceivedGrid2()
                 Me.Refresh()
             Else
-                FilterGridControl.DataSource = BuildReceivedTable(False, 0)
+                GridControl1.DataSource = BuildReceivedTable(False, 0)
                 InitializeReceivedGrid()
                 Me.Refresh()
             End If
@@ -218,28 +219,28 @@ Partial Public Class frmReceivedMain
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditItem.Click, GridView.DoubleClick
         ' An empty grid has no row to edit, so nothing happens.
-        If CType(FilterGridControl.MainView, GridView).RowCount = 0 Then
+        If CType(GridControl1.MainView, GridView).RowCount = 0 Then
         Else
             Try
                 ' Editing goes ahead only when the focused row's value converts to a positive
                 ' whole number. Zero or a negative value leaves without opening the detail form.
-                _pendingAmount = CLng(GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("")))
+                _pendingAmount = CLng(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns("")))
                 If IsNothing(_pendingAmount) Or _pendingAmount > 0 = False Then
                     Exit Sub
                 End If
-                If CType(FilterGridControl.MainView, GridView).RowCount = 0 Then
+                If CType(GridControl1.MainView, GridView).RowCount = 0 Then
                     Exit Sub
                 End If
-                Support.DatabaseModule.IsDataLoaded = True
-                Support.DatabaseModule.IsSaved = True
-                Support.AppFlags.IsEditMode = True
+                IsDataLoaded = True
+                IsSaved = True
+                AppFlags.IsEditMode = True
                 ' Show does not block, so these flags are set only while DisplayEditForm runs. The
                 ' detail form can see them only while it is being created and shown, and they are
                 ' cleared as soon as the call returns.
                 DisplayEditForm()
-                Support.DatabaseModule.IsDataLoaded = False
-                Support.DatabaseModule.IsSaved = False
-                Support.AppFlags.IsEditMode = False
+                IsDataLoaded = False
+                IsSaved = False
+                AppFlags.IsEditMode = False
             Catch ex As Exception
             End Try
         End If

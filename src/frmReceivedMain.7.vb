@@ -12,20 +12,20 @@ Partial Public Class frmReceivedMain
         Try
             ' Reads the focused row first. If no row is focused, the lookup fails and the Catch
             ' below shows the error message.
-            Dim ReceivedID As Integer = GridView.GetDataRow(GridView.FocusedRowHandle).Item("ReceivedID").ToString
+            Dim ReceivedID As Integer = dgvReceived.GetDataRow(dgvReceived.FocusedRowHandle).Item("ReceivedID").ToString
             ' In the ReceivedNo column, keys other than Enter, space and tab do nothing here, and
             ' neither do the Up and Down codes.
-            If (GridView.FocusedColumn.FieldName = "ReceivedNo" AndAlso e.KeyChar <> ControlChars.Cr AndAlso e.KeyChar <> " "c AndAlso e.KeyChar <> vbTab) OrElse e.KeyChar = Chr(Keys.Down) OrElse e.KeyChar = Chr(Keys.Up) Then
+            If (dgvReceived.FocusedColumn.FieldName = "ReceivedNo" AndAlso e.KeyChar <> ControlChars.Cr AndAlso e.KeyChar <> " "c AndAlso e.KeyChar <> vbTab) OrElse e.KeyChar = Chr(Keys.Down) OrElse e.KeyChar = Chr(Keys.Up) Then
             Else
                 If e.KeyChar = Chr(Keys.F5) Then
                     ' The third argument is always True inside this branch.
-                    enable_disable_grid_columns(GridView, Not (GridView.Columns("CostPrice").OptionsColumn.ShowInCustomizationForm), e.KeyChar = Chr(Keys.F5))
+                    enable_disable_grid_columns(dgvReceived, Not (dgvReceived.Columns("CostPrice").OptionsColumn.ShowInCustomizationForm), e.KeyChar = Chr(Keys.F5))
 
                     openXtraform(frmReceivedDetail.Text, New frmReceivedDetail, 1, GridView.GetDataRow(GridView.FocusedRowHandle).Item("ReceivedNo").ToString)
                     dgvReceived_click()
                     isRecordFoundReceived(Me)
                 ElseIf e.KeyChar = Chr(Keys.Enter) Then
-                    enable_disable_grid_columns(GridView, Not (GridView.Columns("CostPrice").OptionsColumn.ShowInCustomizationForm), e.KeyChar = Chr(Keys.Enter))
+                    enable_disable_grid_columns(dgvReceived, Not (dgvReceived.Columns("CostPrice").OptionsColumn.ShowInCustomizationForm), e.KeyChar = Chr(Keys.Enter))
 
                     openXtraform(frmReceivedDetail.Text, New frmReceivedDetail, 3, GridView.GetDataRow(GridView.FocusedRowHandle).Item("ReceivedNo").ToString)
                     dgvReceived_click()
@@ -55,7 +55,7 @@ Partial Public Class frmReceivedMain
 
     Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs) Handles LoadItem.Click
         ' This handler has no Try, so a missing focused row raises to the caller.
-        Dim ReceivedID As Integer = GridView.GetDataRow(GridView.FocusedRowHandle).Item("ReceivedID").ToString
+        Dim ReceivedID As Integer = dgvReceived.GetDataRow(dgvReceived.FocusedRowHandle).Item("ReceivedID").ToString
         isEditMode = 1
         ' Fields are cleared before controls are switched and the details are reloaded.
         setBlankControl(Me)

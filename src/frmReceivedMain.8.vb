@@ -12,17 +12,17 @@ Partial Public Class frmReceivedMain
         Dim cmd As OleDbCommand, SqlParts() As String
         ' Leaves at once when the grid's row count equals the stored value, before any row is
         ' read.
-        If PanelRegistry.Invoke(GridView) = ResourceReader.ReadInt32(123536) Then Exit Sub
+        If PanelRegistry.Invoke(gvReceived) = ResourceReader.ReadInt32(123536) Then Exit Sub
         If AppFlags.IsQuietMode Then
             SelfHolder112.Execute(StringTable2.GetString(31967), StringTable2.GetString(9311), ResourceReader.ReadInt32(123540), ResourceReader.ReadInt32(123544)) : Exit Sub
         End If
         Try
-            RecID = Holder23.Execute(SelfHolder134.Invoke(CriteriaBuilder.Invoke(GridView, ProtectedSelfHolder041.Invoke(GridView), CypressHolder.Invoke(UnitHolder.Invoke(GridView), StringTable2.GetString(241398)))))
-            VNo = SelfHolder134.Invoke(CriteriaBuilder.Invoke(GridView, ProtectedSelfHolder041.Invoke(GridView), CypressHolder.Invoke(UnitHolder.Invoke(GridView), StringTable2.GetString(235954))))
+            RecID = Holder23.Execute(SelfHolder134.Invoke(CriteriaBuilder.Invoke(gvReceived, ProtectedSelfHolder041.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(241398)))))
+            VNo = SelfHolder134.Invoke(CriteriaBuilder.Invoke(gvReceived, ProtectedSelfHolder041.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(235954))))
             ' A record id equal to the stored value stops here, so no count query, prompt or
             ' statement runs.
             If RecID = ResourceReader.ReadInt32(123548) Then Exit Sub
-            Holder043.Invoke(FilterGridControl)
+            Holder043.Invoke(gcReceived)
             StrSQL = InstanceHolder095.Execute(StringTable2.GetString(248928), SlotHolder009.Execute(RecID), StringTable2.GetString(249342))
             Try
                 ' This query runs before the prompt. When its result exceeds the stored limit, the
@@ -64,24 +64,24 @@ Partial Public Class frmReceivedMain
                 If ZincHolder.Invoke(_database, StrSQL) Then
                     StrSQL = DayHolder.Execute(StringTable2.GetString(240588), SlotHolder009.Execute(RecID))
                     ZincHolder.Invoke(_database, StrSQL)
-                    MeterHolder.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
+                    MeterHolder.Invoke(ReportContext.ActiveDocument.ReceiptForm)
                 End If
-                BarcodeLabels.Invoke(GridView, ProtectedSelfHolder041.Invoke(GridView))
-                ModuleHolder.Invoke(lblRecordCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(PanelRegistry.Invoke(GridView)), StringTable2.GetString(29550)))
-                ' lblCountTail is placed from two measures of lblRecordCount plus a fixed offset, so it
+                BarcodeLabels.Invoke(gvReceived, ProtectedSelfHolder041.Invoke(gvReceived))
+                ModuleHolder.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(PanelRegistry.Invoke(gvReceived)), StringTable2.GetString(29550)))
+                ' lblCountTail is placed from two measures of lblCount plus a fixed offset, so it
                 ' moves when the count text changes.
-                AddressHolder.Invoke(lblCountTail, CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(123616))
+                AddressHolder.Invoke(lblCountTail, CompanyHolder.Invoke(lblCount) + InstanceHolder021.Invoke(lblCount) + ResourceReader.ReadInt32(123616))
             End If
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ConfirmClose(sender As Object, e As EventArgs) Handles FilterDateBtn.Click
-        MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        MeterHolder.Invoke(ReportContext.ActiveDocument.SummaryForm)
         ' The flag becomes 1 or 0 so it can be compared with the stored integer.
         If If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(123620) Then Exit Sub
         ' Masking with &HFF keeps only the low 8 bits, so CByte cannot overflow.
-        GridBinder.Invoke(FilterGridControl, LoadReceivedData(CByte(ResourceReader.ReadInt32(123624) And &HFF)))
+        GridBinder.Invoke(gcReceived, LoadReceivedList(CByte(ResourceReader.ReadInt32(123624) And &HFF)))
         ConfigureGridColumns()
         ProtectedSelfHolder103.Invoke(Me)
     End Sub

@@ -7,45 +7,45 @@ Partial Public Class frmReceivedMain
         Dim col As New DevExpress.XtraGrid.Columns.GridColumn
         ' Clearing first lets this method run again without adding duplicate columns. Any earlier
         ' column settings, including user sorting or resizing, are lost.
-        GridView.Columns.Clear()
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(241398))
+        gvReceivedList.Columns.Clear()
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(241398))
         col.Caption = Support.StringTable2.GetString(241398)
         ' UnboundType decides whether the grid reads this field from the data source or expects
         ' its values from an expression or a CustomUnboundColumnData handler.
         col.UnboundType = Support.ResourceReader.ReadInt32(123628)
-        Dim columnIndex As Integer = GridView.Columns.IndexOf(col)
+        Dim columnIndex As Integer = gvReceivedList.Columns.IndexOf(col)
         col.Visible = Support.ResourceReader.ReadInt32(123632) <> 0
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(27341))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(27341))
         col.Caption = Support.StringTable2.GetString(27360)
         col.UnboundType = Support.ResourceReader.ReadInt32(123636)
         col.Visible = Support.ResourceReader.ReadInt32(123640) <> 0
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(235954))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(235954))
         col.Name = Support.StringTable2.GetString(235954)
         col.Caption = Support.StringTable2.GetString(241419)
         col.UnboundType = Support.ResourceReader.ReadInt32(123644)
         col.Visible = Support.ResourceReader.ReadInt32(123648) <> 0
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(235996))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(235996))
         col.Caption = Support.StringTable2.GetString(12823)
         col.UnboundType = Support.ResourceReader.ReadInt32(123652)
         col.AppearanceCell.TextOptions.HAlignment = Support.ResourceReader.ReadInt32(123656)
         col.AppearanceHeader.TextOptions.HAlignment = Support.ResourceReader.ReadInt32(123660)
         col.Visible = Support.ResourceReader.ReadInt32(123664) <> 0
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(232424))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(232424))
         col.Name = Support.StringTable2.GetString(232424)
         col.Caption = Support.StringTable2.GetString(231615)
         col.UnboundType = Support.ResourceReader.ReadInt32(123668)
         col.Visible = Support.ResourceReader.ReadInt32(123672) <> 0
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(232397))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(232397))
         col.Name = Support.StringTable2.GetString(232397)
         col.Caption = Support.StringTable2.GetString(32590)
         col.UnboundType = Support.ResourceReader.ReadInt32(123676)
         col.Visible = Support.ResourceReader.ReadInt32(123680) <> 0
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(174947))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(174947))
         col.Name = Support.StringTable2.GetString(174947)
         col.Caption = Support.StringTable2.GetString(12258)
         col.UnboundType = Support.ResourceReader.ReadInt32(123684)
         col.Visible = Support.ResourceReader.ReadInt32(123688) <> 0
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(134567))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(134567))
         With col
             .Caption = Support.StringTable2.GetString(32685)
             .UnboundType = Support.ResourceReader.ReadInt32(123692)
@@ -57,7 +57,7 @@ Partial Public Class frmReceivedMain
             .AppearanceHeader.TextOptions.HAlignment = Support.ResourceReader.ReadInt32(123704)
             col.Visible = Support.ResourceReader.ReadInt32(123708) <> 0
         End With
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(32714))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(32714))
         With col
             .Caption = Support.StringTable2.GetString(32731)
             .UnboundType = Support.ResourceReader.ReadInt32(123712)
@@ -67,7 +67,7 @@ Partial Public Class frmReceivedMain
             .AppearanceHeader.TextOptions.HAlignment = Support.ResourceReader.ReadInt32(123724)
             col.Visible = Support.ResourceReader.ReadInt32(123728) <> 0
         End With
-        col = GridView.Columns.AddField(Support.StringTable2.GetString(27584))
+        col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(27584))
         With col
             .Caption = Support.StringTable2.GetString(101116)
             .UnboundType = Support.ResourceReader.ReadInt32(123732)
@@ -78,7 +78,7 @@ Partial Public Class frmReceivedMain
             col.Visible = Support.ResourceReader.ReadInt32(123748) <> 0
         End With
         ' DirectCast throws InvalidCastException if the main view is not a GridView.
-        With DirectCast(FilterGridControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        With DirectCast(gcReceivedList.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
             ' This setting decides whether binding a data source adds columns for its fields on
             ' top of the ones built above.
             .OptionsBehavior.AutoPopulateColumns = Support.ResourceReader.ReadInt32(123752) <> 0
@@ -86,7 +86,7 @@ Partial Public Class frmReceivedMain
             .OptionsCustomization.AllowGroup = Support.ResourceReader.ReadInt32(123760) <> 0
             .OptionsCustomization.AllowFilter = Support.ResourceReader.ReadInt32(123764) <> 0
         End With
-        With GridView
+        With gvReceivedList
             .RowHeight = Support.ResourceReader.ReadInt32(123768)
             .ColumnPanelRowHeight = Support.ResourceReader.ReadInt32(123772)
             .Columns(Support.StringTable2.GetString(235996)).SortOrder = Support.ResourceReader.ReadInt32(123776)

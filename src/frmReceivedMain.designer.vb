@@ -507,6 +507,14 @@ Partial Class frmReceivedMain
         Me.Name = "frmReceivedMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Filtros"
+        '
+        'The search code reads the filter's box, dates, check and grid view under these names
+        '
+        Me.txtSearch = Me.FilterTB
+        Me.DateBeginPicker = Me.FilterStartDateTimePicker
+        Me.DateEndPicker = Me.FilterEndDateTimePicker
+        Me.SearchProductCheckBox = Me.ApplicationCheckBox
+        Me.GridView1 = Me.GridView
         Me.Toolbar.ResumeLayout(False)
         Me.FilterIncludeGroupBox.ResumeLayout(False)
         Me.FilterIncludeGroupBox.PerformLayout()

@@ -3,7 +3,7 @@ Namespace Global.Support
         Partial Public Structure DefaultsRecord
             ''' <summary>
             ''' The names the invoice list and the invoice cover page read: the company whose records the
-            ''' list shows (Current, ProductCode) and the company's own details, which Product holds.
+            ''' list shows (Current, ProductCode, CurrentId) and the company's own details, which Product holds.
             ''' </summary>
             Public ReadOnly Property Current As Integer
                 Get
@@ -12,6 +12,12 @@ Namespace Global.Support
             End Property
 
             Public ReadOnly Property ProductCode As Integer
+                Get
+                    Return MasterCompanyId
+                End Get
+            End Property
+
+            Public ReadOnly Property CurrentId As Integer
                 Get
                     Return MasterCompanyId
                 End Get
@@ -73,8 +79,14 @@ Namespace Global.Support
         End Structure
 
         Partial Public Structure ProductRecord
-            ''' <summary>The company whose records the invoice list shows, as Defaults holds it.</summary>
+            ''' <summary>The company whose records the invoice and received lists show, as Defaults holds it.</summary>
             Public ReadOnly Property CompanyCode As Integer
+                Get
+                    Return RecordStore.Defaults.MasterCompanyId
+                End Get
+            End Property
+
+            Public ReadOnly Property CompanyId As Integer
                 Get
                     Return RecordStore.Defaults.MasterCompanyId
                 End Get
