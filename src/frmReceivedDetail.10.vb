@@ -11,13 +11,13 @@ Partial Public Class frmReceivedDetail
     ''' so a key that matches no row leaves the form blank.
     ''' </summary>
     Private Sub FillReceivedDetail(Optional ByVal _date As String = "")
-        Me.txtSupplierName.Clear()
-        Me.txtSupplierName.Tag = ""
+        Me.txtSellerCompany.Clear()
+        Me.txtSellerCompany.Tag = ""
         Me.txtSellerContact.Clear()
-        Me.txtSupplierTaxID.Clear()
-        Me.txtAddress.Clear()
-        Me.txtTelephone.Clear()
-        Me.txtFacsimile.Clear()
+        Me.txtSellerVatNo.Clear()
+        Me.txtSellerAddress.Clear()
+        Me.txtSellerPhone.Clear()
+        Me.txtSellerFax.Clear()
         ' Single quotes are doubled so a quote inside the key stays within the SQL string
         ' literal.
         DatabaseModule.SqlText = StringTable2.GetString(237291) & Replace(_date, "'", "''") & StringTable2.GetString(238157)
@@ -35,10 +35,10 @@ Partial Public Class frmReceivedDetail
             dr = DatabaseModule.Command.ExecuteReader()
             ' Each row overwrites the fields, so if several rows match, the last one is shown.
             While dr.Read()
-                Me.txtSupplierName.Text = dr(StringTable2.GetString(232355)).ToString()
+                Me.txtSellerCompany.Text = dr(StringTable2.GetString(232355)).ToString()
                 ' Val gives 0 for text that is not numeric, so the tag always holds a number.
-                Me.txtSupplierName.Tag = Val(dr(StringTable2.GetString(232376)).ToString())
-                Me.txtSupplierTaxID.Text = dr(StringTable2.GetString(232397)).ToString()
+                Me.txtSellerCompany.Tag = Val(dr(StringTable2.GetString(232376)).ToString())
+                Me.txtSellerVatNo.Text = dr(StringTable2.GetString(232397)).ToString()
                 ' The extra value is appended to the contact only when it is not blank. Its
                 ' leading separator depends on whether the value matches either stored string
                 ' or the flag is set.
@@ -65,46 +65,46 @@ Partial Public Class frmReceivedDetail
                             ' When the second and third parts are both empty, only the first
                             ' part is shown and the fourth is dropped.
                             If secondPart <> "" And thirdPart <> "" Then
-                                Me.txtAddress.Text = firstPart & StringTable2.GetString(69574) & secondPart & StringTable2.GetString(69581) & thirdPart & StringTable2.GetString(69588) & fourthPart
+                                Me.txtSellerAddress.Text = firstPart & StringTable2.GetString(69574) & secondPart & StringTable2.GetString(69581) & thirdPart & StringTable2.GetString(69588) & fourthPart
                             ElseIf secondPart <> "" And thirdPart = "" Then
-                                Me.txtAddress.Text = firstPart & StringTable2.GetString(69574) & secondPart & StringTable2.GetString(69588) & fourthPart
+                                Me.txtSellerAddress.Text = firstPart & StringTable2.GetString(69574) & secondPart & StringTable2.GetString(69588) & fourthPart
                             ElseIf secondPart = "" And thirdPart <> "" Then
-                                Me.txtAddress.Text = firstPart & StringTable2.GetString(69581) & thirdPart & StringTable2.GetString(69588) & fourthPart
+                                Me.txtSellerAddress.Text = firstPart & StringTable2.GetString(69581) & thirdPart & StringTable2.GetString(69588) & fourthPart
                             Else
-                                Me.txtAddress.Text = firstPart
+                                Me.txtSellerAddress.Text = firstPart
                             End If
-                            Me.chkVatInclude.Checked = ResourceReader.ReadInt32(118468) <> 0
+                            Me.chkAmountFlag.Checked = ResourceReader.ReadInt32(118468) <> 0
                         Else
                             If secondPart <> "" And thirdPart <> "" Then
-                                Me.txtAddress.Text = firstPart & StringTable2.GetString(69591) & secondPart & StringTable2.GetString(69588) & thirdPart & StringTable2.GetString(69588) & fourthPart
+                                Me.txtSellerAddress.Text = firstPart & StringTable2.GetString(69591) & secondPart & StringTable2.GetString(69588) & thirdPart & StringTable2.GetString(69588) & fourthPart
                             ElseIf secondPart <> "" And thirdPart = "" Then
-                                Me.txtAddress.Text = firstPart & StringTable2.GetString(69591) & secondPart & StringTable2.GetString(69588) & fourthPart
+                                Me.txtSellerAddress.Text = firstPart & StringTable2.GetString(69591) & secondPart & StringTable2.GetString(69588) & fourthPart
                             ElseIf secondPart = "" And thirdPart <> "" Then
-                                Me.txtAddress.Text = firstPart & StringTable2.GetString(69588) & thirdPart & StringTable2.GetString(69588) & fourthPart
+                                Me.txtSellerAddress.Text = firstPart & StringTable2.GetString(69588) & thirdPart & StringTable2.GetString(69588) & fourthPart
                             Else
-                                Me.txtAddress.Text = firstPart
+                                Me.txtSellerAddress.Text = firstPart
                             End If
-                            Me.chkVatInclude.Checked = ResourceReader.ReadInt32(118616) <> 0
+                            Me.chkAmountFlag.Checked = ResourceReader.ReadInt32(118616) <> 0
                         End If
-                        Me.chkCusEng.Checked = ResourceReader.ReadInt32(118620) <> 0
-                        Me.chkBangkok.Checked = ResourceReader.ReadInt32(118624) <> 0
+                        Me.chkAddressFlag1.Checked = ResourceReader.ReadInt32(118620) <> 0
+                        Me.chkAddressFlag2.Checked = ResourceReader.ReadInt32(118624) <> 0
                     Else
                         ' When the flag is set, all four parts are joined without any
                         ' emptiness checks. Blank parts therefore produce adjacent separators.
-                        Me.txtAddress.Text = firstPart & StringTable2.GetString(69588) & secondPart & StringTable2.GetString(69588) & thirdPart & StringTable2.GetString(69588) & fourthPart
-                        Me.chkCusEng.Checked = ResourceReader.ReadInt32(118660) <> 0
-                        Me.chkBangkok.Checked = ResourceReader.ReadInt32(118664) <> 0
+                        Me.txtSellerAddress.Text = firstPart & StringTable2.GetString(69588) & secondPart & StringTable2.GetString(69588) & thirdPart & StringTable2.GetString(69588) & fourthPart
+                        Me.chkAddressFlag1.Checked = ResourceReader.ReadInt32(118660) <> 0
+                        Me.chkAddressFlag2.Checked = ResourceReader.ReadInt32(118664) <> 0
                     End If
                 End If
-                Me.txtTelephone.Text = dr(StringTable2.GetString(53590)).ToString()
-                Me.txtFacsimile.Text = dr(StringTable2.GetString(53609)).ToString()
+                Me.txtSellerPhone.Text = dr(StringTable2.GetString(53590)).ToString()
+                Me.txtSellerFax.Text = dr(StringTable2.GetString(53609)).ToString()
                 ' This field holds the contact alone, without the appended value.
-                Me.txtCusName.Text = "" & dr(StringTable2.GetString(232424)).ToString()
-                Me.txtCusAddress.Text = firstPart
-                Me.txtCusAmphur.Text = secondPart
-                Me.txtCusProvince.Text = thirdPart
-                Me.txtCusPostCode.Text = fourthPart
-                Me.txtCusPhone.Text = Trim(dr(StringTable2.GetString(53590)).ToString())
+                Me.txtContactName.Text = "" & dr(StringTable2.GetString(232424)).ToString()
+                Me.txtAddressLine1.Text = firstPart
+                Me.txtAddressLine2.Text = secondPart
+                Me.txtAddressLine3.Text = thirdPart
+                Me.txtAddressLine4.Text = fourthPart
+                Me.txtPhoneNo.Text = Trim(dr(StringTable2.GetString(53590)).ToString())
             End While
             dr.Close()
             DatabaseModule.Command.Dispose()

@@ -19,13 +19,13 @@ Partial Public Class frmReceivedDetail
         Dim strDes As String = ""
         ' The loop counter is a Byte, so both bounds must stay within 0 to 255. CByte raises
         ' OverflowException if the grid limit minus the offset falls below 0 or rises above 255.
-        For i As Byte = CByte(ResourceReader.ReadInt32(119680)) To CByte(KestrelHolder.GetLimit(dgvData) - ResourceReader.ReadInt32(119684)) Step CByte(ResourceReader.ReadInt32(119704))
+        For i As Byte = CByte(ResourceReader.ReadInt32(119680)) To CByte(KestrelHolder.GetLimit(grdDescription) - ResourceReader.ReadInt32(119684)) Step CByte(ResourceReader.ReadInt32(119704))
             ' Only this branch passes a third string to the join. The other branch joins the cell
             ' text alone.
-            If If(i = RoundingHolder.Invoke(Holder41.Invoke(dgvData)) - ResourceReader.ReadInt32(119688), 1, 0) = ResourceReader.ReadInt32(119692) Then
-                strDes = InstanceHolder095.Apply(strDes, SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), i)), ResourceReader.ReadInt32(119696)))), StringTable2.GetString(130359))
+            If If(i = RoundingHolder.Invoke(Holder41.Invoke(grdDescription)) - ResourceReader.ReadInt32(119688), 1, 0) = ResourceReader.ReadInt32(119692) Then
+                strDes = InstanceHolder095.Apply(strDes, SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDescription), i)), ResourceReader.ReadInt32(119696)))), StringTable2.GetString(130359))
             Else
-                strDes = DayHolder.Apply(strDes, SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), i)), ResourceReader.ReadInt32(119700)))))
+                strDes = DayHolder.Apply(strDes, SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDescription), i)), ResourceReader.ReadInt32(119700)))))
             End If
         Next
         Return strDes
@@ -33,7 +33,7 @@ Partial Public Class frmReceivedDetail
     Private Function BuildReportText() As String
         ' SqlText is shared module state. It is set here for this query and overwritten before the
         ' counter query below, so after this returns it holds the second statement.
-        DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(18980), SelfHolder007.Apply(RecordStore.Defaults.MasterCompanyId))
+        DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(18980), SelfHolder007.Apply(RecordStore.Defaults.RecordId))
         Dim bytNumber As Byte
         Dim strPrefix, strValue, strYear As String
         Dim dt As DataTable = DataAccess.Invoke(_database, DatabaseModule.SqlText, StringTable2.GetString(53713), StringTable2.GetString(53920), StringTable2.GetString(54113), StringTable2.GetString(54395))
@@ -89,9 +89,9 @@ Partial Public Class frmReceivedDetail
     ''' </summary>
     Private Sub OnPaperCheckChanged(sender As Object, e As EventArgs) Handles chkPaper.CheckedChanged
         If BoolConverter.Invoke(chkPaper) Then
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119776) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119776) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119780) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119780) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
@@ -99,11 +99,11 @@ Partial Public Class frmReceivedDetail
     Private Sub OnTemplateChanged(sender As Object, e As EventArgs) Handles chkTemplate.CheckedChanged
         ' Both columns are switched together in each branch, so keep the pairs in step.
         If BatchHolder2.Invoke(chkTemplate) Then
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119784) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119788) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119784) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119788) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119792) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119796) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119792) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119796) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
@@ -139,7 +139,7 @@ Partial Public Class frmReceivedDetail
         Dim r As DialogResult = MeterHolder.Invoke(frmListAllContacs)
         If EmptyStringCheck.Apply(DatabaseModule.UserName) > ResourceReader.ReadInt32(119824) Or If(SlotHolder106.Apply(SelfHolder042.Apply(DatabaseModule.UserName), "", ResourceReader.ReadInt32(119828) <> 0) = ResourceReader.ReadInt32(119832), 1, 0) = ResourceReader.ReadInt32(119836) Then
             ' The selection is applied only if one of the two checks on the returned name passes.
-            LoadReceivedDetail(DatabaseModule.UserName)
+            LoadReceivedDetail2(DatabaseModule.UserName)
         End If
         ' Cleared again so later readers of the shared field do not see this pick.
         DatabaseModule.UserName = ""

@@ -6,9 +6,9 @@ Partial Public Class frmReceivedDetail
 #Region "Save Events"
 
     Private Sub OnSaveClicked(sender As Object, e As EventArgs) Handles btnSave.Click
-        ' VB's Or does not short-circuit, so all three checks on txtReceivedID run every time,
+        ' VB's Or does not short-circuit, so all three checks on txtReceivedNo run every time,
         ' even after the first one has already marked it invalid.
-        Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedID), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or Holder011.Execute(Holder045.Invoke(txtReceivedID)) Or ReportExporter.Invoke(Holder045.Invoke(txtReceivedID)) = ResourceReader.ReadInt32(120108)
+        Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedNo), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or Holder011.Execute(Holder045.Invoke(txtReceivedNo)) Or ReportExporter.Invoke(Holder045.Invoke(txtReceivedNo)) = ResourceReader.ReadInt32(120108)
         If isInvalid Then
 
             Dim answer As DialogResult = SelfHolder112.Execute(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
@@ -17,11 +17,11 @@ Partial Public Class frmReceivedDetail
         Else
             ' The grid is checked only when the received number passes. A failing number shows its
             ' own message and skips this check.
-            isInvalid = KestrelHolder.Invoke(dgvData) = ResourceReader.ReadInt32(120120)
+            isInvalid = KestrelHolder.Invoke(dgvReceivedItems) = ResourceReader.ReadInt32(120120)
             If isInvalid Then
 
                 Dim result As DialogResult = SelfHolder112.Execute(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(120124), MessageBoxButtons), CType(ResourceReader.ReadInt32(120128), MessageBoxIcon))
-                Dim focused As Boolean = Holder043.Invoke(txtSearch)
+                Dim focused As Boolean = Holder043.Invoke(txtItemSearch)
 
             Else
                 LabelPrinter2.Invoke(lblStatus, lblNotSaved)
@@ -129,7 +129,7 @@ Partial Public Class frmReceivedDetail
     Private Sub OnValidateAndRefresh(sender As Object, e As EventArgs) Handles txtDiscountPercent.Validated
         ' Both conditions are evaluated (Or). If either matches, the quantity text is replaced
         ' before the totals run, so CalculateReceivedTotals never sees the rejected value.
-        If SlotHolder106.Execute(Holder045.Invoke(txtQty), "", ResourceReader.ReadInt32(120188) <> 0) = ResourceReader.ReadInt32(120192) Or EmptyStringCheck.Execute(Holder045.Invoke(txtQty)) = ResourceReader.ReadInt32(120196) Then SlotHolder075.Invoke(txtQty, StringTable2.GetString(12928))
+        If SlotHolder106.Execute(Holder045.Invoke(txtReceivedQty), "", ResourceReader.ReadInt32(120188) <> 0) = ResourceReader.ReadInt32(120192) Or EmptyStringCheck.Execute(Holder045.Invoke(txtReceivedQty)) = ResourceReader.ReadInt32(120196) Then SlotHolder075.Invoke(txtReceivedQty, StringTable2.GetString(12928))
         ' Totals refresh on every call, whether or not the field was reset.
         CalculateReceivedTotals()
     End Sub
@@ -140,14 +140,14 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnUpdateRowState(sender As Object, e As EventArgs) Handles dgvData.SelectionChanged
-        If BatchHolder2.Invoke(chkShowDetail) Then
+        If BatchHolder2.Invoke(chkShowDetails) Then
             ' Each branch sets both columns from its own configured values. Totals are recomputed
             ' afterwards whichever branch ran.
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120212) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120216) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120212) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120216) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120220) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvData), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120224) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120220) <> 0)
+            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120224) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
@@ -158,23 +158,23 @@ Partial Public Class frmReceivedDetail
 
     Private Sub OnAutoCompleteSetup(sender As Object, e As EventArgs) Handles chkItemNameSearch.CheckedChanged
         ' Holder114 runs before the mode, source and list are set, in both branches.
-        Holder114.Invoke(txtSearch)
+        Holder114.Invoke(txtItemSearch)
         ' The two branches differ only in the mode and source values. Each one fills a collection
-        ' before assigning it to txtSearch.
+        ' before assigning it to txtItemSearch.
         If BoolConverter.Invoke(chkItemNameSearch) Then
-            InstanceHolder059.Invoke(txtSearch, CType(ResourceReader.ReadInt32(120228), AutoCompleteMode))
-            QuoteHolder2.Invoke(txtSearch, CType(ResourceReader.ReadInt32(120232), AutoCompleteSource))
+            InstanceHolder059.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120228), AutoCompleteMode))
+            QuoteHolder2.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120232), AutoCompleteSource))
             Dim items As AutoCompleteStringCollection = SelfHolder126.Execute()
             LoadAutoCompleteItems(items)
-            InstanceHolder124.Invoke(txtSearch, items)
+            InstanceHolder124.Invoke(txtItemSearch, items)
         Else
-            InstanceHolder059.Invoke(txtSearch, CType(ResourceReader.ReadInt32(120236), AutoCompleteMode))
-            QuoteHolder2.Invoke(txtSearch, CType(ResourceReader.ReadInt32(120240), AutoCompleteSource))
+            InstanceHolder059.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120236), AutoCompleteMode))
+            QuoteHolder2.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120240), AutoCompleteSource))
             Dim items As AutoCompleteStringCollection = SelfHolder126.Execute()
             LoadAutoCompleteItems(items)
-            InstanceHolder124.Invoke(txtSearch, items)
+            InstanceHolder124.Invoke(txtItemSearch, items)
         End If
-        Dim focused As Boolean = Holder043.Invoke(txtSearch)
+        Dim focused As Boolean = Holder043.Invoke(txtItemSearch)
     End Sub
 
 #End Region

@@ -42,11 +42,11 @@ Partial Public Class frmReceivedDetail
 
         ' The customer is checked before the type, so only the first missing field is reported at
         ' a time.
-        If txtCusName.Text = "" Or String.IsNullOrEmpty(txtCusName.Text) Or Len(txtCusName.Text) = 0 Then
+        If txtCoverCustomer.Text = "" Or String.IsNullOrEmpty(txtCoverCustomer.Text) Or Len(txtCoverCustomer.Text) = 0 Then
             MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Switches to the cover-page tab so the focused field is visible when the check fails.
-            tabReceived.SelectedTab = tabItemPrint
-            txtCusName.Focus()
+            tabMain.SelectedTab = tabCoverPage
+            txtCoverName.Focus()
         ElseIf cboCoverType.SelectedIndex = -1 Then
             MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cboCoverLayout.Focus()
@@ -54,8 +54,8 @@ Partial Public Class frmReceivedDetail
             Try
                 arcover = GetCoverPage()
                 arcover.Run()
-                Viewer2.ReportViewer.Zoom = 1.0F
-                Viewer2.Document = arcover.Document
+                swCoverPage.ReportViewer.Zoom = 1.0F
+                swCoverPage.Document = arcover.Document
             Catch exCover As System.Exception
                 ex = exCover
                 If Strings.Left(ex.Message, 14) = "" Then
@@ -88,8 +88,8 @@ Partial Public Class frmReceivedDetail
         ph.Id = 100
         ' The separator is inserted at the same index after the placeholder, so it ends up in
         ' front of the picker on the toolbar.
-        Viewer2.Toolbar.Tools.Insert(22, ph)
-        Viewer2.Toolbar.Tools.Insert(22, New DataDynamics.ActiveReports.Toolbar.Separator)
+        swCoverPage.Toolbar.Tools.Insert(22, ph)
+        swCoverPage.Toolbar.Tools.Insert(22, New DataDynamics.ActiveReports.Toolbar.Separator)
     End Sub
 
     'Cover Page
@@ -98,8 +98,8 @@ Partial Public Class frmReceivedDetail
 
         Dim arcover As arCoverPage = GetCoverPage()
         arcover.Run()
-        Viewer2.ReportViewer.Zoom = 1.0F
-        Viewer2.Document = arcover.Document
+        swCoverPage.ReportViewer.Zoom = 1.0F
+        swCoverPage.Document = arcover.Document
     End Sub
 
     Private Sub ShowCoverPreview(sender As Object, e As System.EventArgs) Handles btnPaperForm.Click
@@ -107,8 +107,8 @@ Partial Public Class frmReceivedDetail
 
         Dim arcover As arCoverPage = GetCoverPage()
         arcover.Run()
-        Viewer2.ReportViewer.Zoom = 1.0F
-        Viewer2.Document = arcover.Document
+        swCoverPage.ReportViewer.Zoom = 1.0F
+        swCoverPage.Document = arcover.Document
     End Sub
 
     Private Sub OnPageTypeChanged(sender As Object, e As System.EventArgs) Handles cboCoverLayout.SelectedIndexChanged
@@ -123,16 +123,16 @@ Partial Public Class frmReceivedDetail
                 Dim arcover As arCoverPage = GetCoverPage()
                 ' Run must finish before Document is read, or the viewer gets an empty document.
                 arcover.Run()
-                Viewer2.ReportViewer.Zoom = 1.0F
-                Viewer2.Document = arcover.Document
+                swCoverPage.ReportViewer.Zoom = 1.0F
+                swCoverPage.Document = arcover.Document
 
             Case 1
                 CoverPageType = ePreviewDoc.Invoice
 
                 Dim arcover As arCoverPage = GetCoverPage()
                 arcover.Run()
-                Viewer2.ReportViewer.Zoom = 1.0F
-                Viewer2.Document = arcover.Document
+                swCoverPage.ReportViewer.Zoom = 1.0F
+                swCoverPage.Document = arcover.Document
         End Select
 
     End Sub
@@ -192,9 +192,9 @@ Partial Public Class frmReceivedDetail
     Private Sub UpdateEnabledState(sender As Object, e As System.EventArgs) Handles chkCoverPage.CheckedChanged
         ' Disabling the panel also disables every control inside it.
         If chkCoverPage.Checked Then
-            Panel3.Enabled = True
+            pnlCoverPage.Enabled = True
         Else
-            Panel3.Enabled = False
+            pnlCoverPage.Enabled = False
         End If
     End Sub
 

@@ -23,23 +23,23 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnConfirmDialogClosed(sender As Object, e As EventArgs)
-        Dim _response As DialogResult = ReportContext.ActiveDocument.ConfirmPrompt.ShowDialog()
+        Dim _response As DialogResult = ReportContext.ActiveDocument.ConfirmDialog.ShowDialog()
     End Sub
 
     Private Sub ShowReceivedSummary(sender As Object, e As EventArgs)
-        lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(dtpDateInvoice.Value, dtpDateInvoice.Value)
+        lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(CurrencyTextBoxX11.Value, CurrencyTextBoxX11.Value)
     End Sub
 
     Private Sub ShowReceivedSummaryCurrency(sender As Object, e As EventArgs)
-        lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(CDate(dtpDateInvoice.Text), CDate(dtpDateInvoice.Text))
+        lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(CDate(CurrencyTextBoxX11.Text), CDate(CurrencyTextBoxX11.Text))
     End Sub
 
     Private Sub UpdateSelectionState(sender As Object, e As EventArgs)
-        If dgvData.RowCount = 0 Then Exit Sub
+        If dgvInvoice.RowCount = 0 Then Exit Sub
         If chkSelectAll.Checked Then
-            dgvData.Columns("colSelect").Visible = True
+            dgvInvoice.Columns("colSelect").Visible = True
         Else
-            dgvData.Columns("colSelect").Visible = False
+            dgvInvoice.Columns("colSelect").Visible = False
         End If
     End Sub
 
@@ -71,9 +71,9 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub MoveSelectedRowUp(sender As Object, e As EventArgs) Handles btnMoveUp.Click
-        If dgvData.RowCount = 0 Then Exit Sub
+        If dgvInvoice.RowCount = 0 Then Exit Sub
         Try
-            With dgvData
+            With dgvInvoice
                 Dim RowIndex As Integer = .SelectedCells(0).OwningRow.Index
                 ' The top row cannot move up, and this guard keeps the insert index at zero or
                 ' more.
@@ -95,9 +95,9 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub MoveSelectedRowDown(sender As Object, e As EventArgs) Handles btnMoveDown.Click
-        If dgvData.RowCount = 0 Then Exit Sub
+        If dgvInvoice.RowCount = 0 Then Exit Sub
         Try
-            With dgvData
+            With dgvInvoice
                 Dim RowIndex As Integer = .SelectedCells(0).OwningRow.Index
                 If RowIndex = .Rows.Count - 1 Then Exit Sub
                 Dim ColIndex As Integer = .SelectedCells(0).OwningColumn.Index
@@ -117,7 +117,7 @@ Partial Public Class frmReceivedDetail
 
     Private Sub OnTabSelectionChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs) Handles tabReceived.SelectedTabChanged
         ' Indexes other than 0 to 2 leave visibility as it was.
-        Select Case tabReceived.SelectedTabIndex
+        Select Case SuperTabControl4.SelectedTabIndex
             Case 0
                 LabelX161.Visible = True
                 CurrencyTextBoxX10.Visible = True

@@ -36,7 +36,7 @@ Partial Class frmReceivedDetail
             Case 5
                 ' This passes the event arguments on to the sender-and-args overload, unlike
                 ' offset 0, which passes a string.
-                Me.OnValidateAndRefresh(sender, e)
+                Me.ValidateAndSave(sender, e)
             Case 7
                 Me.Close()
         End Select

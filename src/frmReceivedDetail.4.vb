@@ -24,31 +24,31 @@ Partial Public Class frmReceivedDetail
         Holder49.Invoke(cmd, DatabaseModule.Connection)
         StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
-        newRowIndex = KestrelHolder.GetLimit(dgvData)
+        newRowIndex = KestrelHolder.GetLimit(dgvReceived)
         InstanceHolder109.Invoke(DatabaseModule.Reader)
         cond = RavenHolder.Invoke(DatabaseModule.Reader)
         If cond Then
             found = ResourceReader.ReadInt32(117224) <> 0
             Dim firstIndex As Integer = ResourceReader.ReadInt32(117228)
-            lastIndex = KestrelHolder.GetLimit(dgvData) - ResourceReader.ReadInt32(117232)
+            lastIndex = KestrelHolder.GetLimit(dgvReceived) - ResourceReader.ReadInt32(117232)
             For rowIndex = firstIndex To lastIndex Step ResourceReader.ReadInt32(117296)
-                cond = OpalHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117236))),
+                cond = OpalHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117236))),
                                        SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))),
                                        ResourceReader.ReadInt32(117240) <> 0)
                 If cond Then
-                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117244)),
-                                                  SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117248)))) + ResourceReader.ReadDouble(117252),
+                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117244)),
+                                                  SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117248)))) + ResourceReader.ReadDouble(117252),
                                                                      StringTable2.GetString(10638)))
-                    amount = SharedHolder124.Call(StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117260))),
-                                                                      CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117264)))))
+                    amount = SharedHolder124.Call(StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117260))),
+                                                                      CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117264)))))
                     cond = BatchHolder2.Invoke(chkMode)
                     If cond Then
-                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117268)),
-                                                      BudgetHolder2.Call(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117272)))))
+                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117268)),
+                                                      BudgetHolder2.Call(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117272)))))
                     Else
-                        remaining = SharedHolder124.Call(SelfHolder077.Call(StockTransfers.Call(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117276)))),
+                        remaining = SharedHolder124.Call(SelfHolder077.Call(StockTransfers.Call(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117276)))),
                                                                             ResourceReader.ReadInt32(117280)))
-                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), rowIndex)), ResourceReader.ReadInt32(117284)), amount - remaining)
+                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117284)), amount - remaining)
                     End If
                     CalculateReceivedTotals()
                     found = ResourceReader.ReadInt32(117288) <> 0
@@ -58,7 +58,7 @@ Partial Public Class frmReceivedDetail
             Next
             cond = (If(found, 1, 0) = ResourceReader.ReadInt32(117300))
             If cond Then
-                If AppFlags.IsQuietMode AndAlso (If(KestrelHolder.GetLimit(dgvData) < ResourceReader.ReadInt32(117304), 1, 0) = ResourceReader.ReadInt32(117308)) Then
+                If AppFlags.IsQuietMode AndAlso (If(KestrelHolder.GetLimit(dgvReceived) < ResourceReader.ReadInt32(117304), 1, 0) = ResourceReader.ReadInt32(117308)) Then
                     SelfHolder112.Call(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(117312), MessageBoxButtons), CType(ResourceReader.ReadInt32(117316), MessageBoxIcon))
                     ReaderCloser.Invoke(DatabaseModule.Reader)
                     SlotHolder062.Invoke(cmd)
@@ -67,36 +67,36 @@ Partial Public Class frmReceivedDetail
                     result = ResourceReader.ReadInt32(117320) <> 0
                     Return result
                 End If
-                Dim rows As DataGridViewRowCollection = Holder41.Invoke(dgvData)
+                Dim rows As DataGridViewRowCollection = Holder41.Invoke(dgvReceived)
                 values = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(117324))
                 values(ResourceReader.ReadInt32(117328)) = newRowIndex
                 ProtectedSelfHolder130.Invoke(rows, values)
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117332)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117332)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117336)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117336)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8985))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117340)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117340)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9004))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117344)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117344)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(124523))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117348)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117348)),
                                               SlotHolder026.Call(DoubleConverter.Call(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9027)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117352)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117352)),
                                               StringTable2.GetString(18971))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117356)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117356)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18453))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117360)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117360)),
                                               StringTable2.GetString(10638))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117364)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117364)),
                                               StringTable2.GetString(12928))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117368)),
-                                              StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117372))),
-                                                                  CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117376)))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117380)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117368)),
+                                              StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117372))),
+                                                                  CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117376)))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117380)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18495))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117384)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117384)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18510))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvData), CInt(newRowIndex))), ResourceReader.ReadInt32(117388)),
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117388)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18529))))
                 CalculateReceivedTotals()
                 result = ResourceReader.ReadInt32(117392) <> 0

@@ -22,7 +22,7 @@ Partial Public Class frmReceivedDetail
         DatabaseModule.Reader = _Cmd.ExecuteReader()
         ' The row count is taken before anything is added, so it becomes the index of the row
         ' appended below.
-        _NewRow = dgvData.RowCount
+        _NewRow = grid_tech.RowCount
         Dim _HasRows As Boolean = DatabaseModule.Reader.HasRows
 
         ' Only the first record returned is used. With no record, nothing changes in the grid and
@@ -31,17 +31,17 @@ Partial Public Class frmReceivedDetail
             _Found = ResourceReader.ReadInt32(117404) <> 0
             ' The loop stops at the first matching row, so if the same item appears twice, only
             ' the earlier row is updated.
-            For i = ResourceReader.ReadInt32(117408) To dgvData.RowCount - ResourceReader.ReadInt32(117412) Step ResourceReader.ReadInt32(117476)
-                If dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117416)).Value = DatabaseModule.Reader(StringTable2.GetString(8966)) Then
-                    dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117424)).Value = Format(CDbl(dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117428)).Value) + ResourceReader.ReadDouble(117432), StringTable2.GetString(10638))
-                    _Amount = CDbl(dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117440)).Value * dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117444)).Value)
+            For i = ResourceReader.ReadInt32(117408) To grid_tech.RowCount - ResourceReader.ReadInt32(117412) Step ResourceReader.ReadInt32(117476)
+                If grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117416)).Value = DatabaseModule.Reader(StringTable2.GetString(8966)) Then
+                    grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117424)).Value = Format(CDbl(grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117428)).Value) + ResourceReader.ReadDouble(117432), StringTable2.GetString(10638))
+                    _Amount = CDbl(grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117440)).Value * grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117444)).Value)
                     ' When checked, the discount cell is subtracted as an amount; otherwise it is
                     ' applied as a proportion of the amount.
                     If chk_LockGST.Checked Then
-                        dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117448)).Value = _Amount - dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117452)).Value
+                        grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117448)).Value = _Amount - grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117452)).Value
                     Else
-                        _Disc = CDbl(_Amount * dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117456)).Value / ResourceReader.ReadInt32(117460))
-                        dgvData.Rows(i).Cells(ResourceReader.ReadInt32(117464)).Value = _Amount - _Disc
+                        _Disc = CDbl(_Amount * grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117456)).Value / ResourceReader.ReadInt32(117460))
+                        grid_tech.Rows(i).Cells(ResourceReader.ReadInt32(117464)).Value = _Amount - _Disc
                     End If
                     CalculateReceivedTotals()
                     _Found = ResourceReader.ReadInt32(117468) <> 0
@@ -54,7 +54,7 @@ Partial Public Class frmReceivedDetail
                 ' This early return closes the reader and command itself and keeps the entered
                 ' text selected for retyping, unlike the normal exit, which clears it.
                 If AppFlags.IsQuietMode Then
-                    If If(dgvData.RowCount < ResourceReader.ReadInt32(117484), 1, 0) = ResourceReader.ReadInt32(117488) Then
+                    If If(grid_tech.RowCount < ResourceReader.ReadInt32(117484), 1, 0) = ResourceReader.ReadInt32(117488) Then
                         Dim _Result As DialogResult = MessageBox.Show(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(117492), MessageBoxButtons), CType(ResourceReader.ReadInt32(117496), MessageBoxIcon))
                         DatabaseModule.Reader.Close()
                         _Cmd.Dispose()
@@ -65,23 +65,23 @@ Partial Public Class frmReceivedDetail
                     End If
                 End If
 
-                Dim B As DataGridViewRowCollection = dgvData.Rows
+                Dim B As DataGridViewRowCollection = grid_tech.Rows
                 ReDim DRR(ResourceReader.ReadInt32(117504) - 1)
                 DRR(ResourceReader.ReadInt32(117508)) = _NewRow
                 Dim _Index As Integer = B.Add(DRR)
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117512)).Value = DatabaseModule.Reader(StringTable2.GetString(8966))
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117516)).Value = DatabaseModule.Reader(StringTable2.GetString(8985))
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117520)).Value = DatabaseModule.Reader(StringTable2.GetString(9004))
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117524)).Value = DatabaseModule.Reader(StringTable2.GetString(124523))
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117528)).Value = Format(CDbl(DatabaseModule.Reader(StringTable2.GetString(9027))), StringTable2.GetString(10638))
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117532)).Value = StringTable2.GetString(18971)
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117536)).Value = DatabaseModule.Reader(StringTable2.GetString(18453))
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117540)).Value = StringTable2.GetString(10638)
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117544)).Value = StringTable2.GetString(12928)
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117548)).Value = dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117552)).Value * dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117556)).Value
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117560)).Value = DatabaseModule.Reader(StringTable2.GetString(18495))
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117564)).Value = DatabaseModule.Reader(StringTable2.GetString(18510))
-                dgvData.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117568)).Value = DatabaseModule.Reader(StringTable2.GetString(18529))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117512)).Value = DatabaseModule.Reader(StringTable2.GetString(8966))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117516)).Value = DatabaseModule.Reader(StringTable2.GetString(8985))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117520)).Value = DatabaseModule.Reader(StringTable2.GetString(9004))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117524)).Value = DatabaseModule.Reader(StringTable2.GetString(124523))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117528)).Value = Format(CDbl(DatabaseModule.Reader(StringTable2.GetString(9027))), StringTable2.GetString(10638))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117532)).Value = StringTable2.GetString(18971)
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117536)).Value = DatabaseModule.Reader(StringTable2.GetString(18453))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117540)).Value = StringTable2.GetString(10638)
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117544)).Value = StringTable2.GetString(12928)
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117548)).Value = grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117552)).Value * grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117556)).Value
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117560)).Value = DatabaseModule.Reader(StringTable2.GetString(18495))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117564)).Value = DatabaseModule.Reader(StringTable2.GetString(18510))
+                grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117568)).Value = DatabaseModule.Reader(StringTable2.GetString(18529))
                 CalculateReceivedTotals()
                 _Ok = ResourceReader.ReadInt32(117572) <> 0
             End If

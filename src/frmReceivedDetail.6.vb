@@ -11,70 +11,70 @@ Partial Public Class frmReceivedDetail
         Me.txtTotalQty.Text = CStr(Support.ResourceReader.ReadInt32(117612))
         Dim dblAmt, dblDisc, dblNet, dblVatRate, dblNetAmt, dblVatFactor As Double
 
-        For intRow = Support.ResourceReader.ReadInt32(117616) To Me.dgvData.Rows.Count - Support.ResourceReader.ReadInt32(117620) Step Support.ResourceReader.ReadInt32(117668)
+        For intRow = Support.ResourceReader.ReadInt32(117616) To Me.dgvList.Rows.Count - Support.ResourceReader.ReadInt32(117620) Step Support.ResourceReader.ReadInt32(117668)
             ' Each row amount is the product of two cells, rounded through the shared format
             ' string before it is added. The running total is rounded again after every row, so
             ' the rounding applies per row and not once at the end.
-            dblAmt = CDbl(Format(Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117624)).Value * Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117628)).Value, Support.StringTable2.GetString(9062)))
+            dblAmt = CDbl(Format(Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117624)).Value * Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117628)).Value, Support.StringTable2.GetString(9062)))
             dblTotalAmt = CDbl(Format(dblTotalAmt + dblAmt, Support.StringTable2.GetString(9062)))
-            If Me.optDiscountBaht.Checked Then
+            If Me.chkDiscAmount.Checked Then
                 ' The row's net is written back into the grid first and then read from a cell, so
                 ' the grid holds each row's net after this runs.
-                Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117632)).Value = dblAmt - Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117636)).Value
-                dblNetTot += CDbl(Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117640)).Value)
-                dblDiscAmtTot += CDbl(Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117644)).Value)
+                Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117632)).Value = dblAmt - Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117636)).Value
+                dblNetTot += CDbl(Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117640)).Value)
+                dblDiscAmtTot += CDbl(Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117644)).Value)
             Else
                 ' Discount as a percentage of the row amount. It is only summed here and not
                 ' written to a cell.
-                dblDisc = CDbl(dblAmt * Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117648)).Value / Support.ResourceReader.ReadInt32(117652))
-                Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117656)).Value = dblAmt - dblDisc
-                dblNetTot += CDbl(Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117660)).Value)
+                dblDisc = CDbl(dblAmt * Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117648)).Value / Support.ResourceReader.ReadInt32(117652))
+                Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117656)).Value = dblAmt - dblDisc
+                dblNetTot += CDbl(Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117660)).Value)
                 dblDiscPercentTot += dblDisc
             End If
             ' The quantity total builds up through the text box. Val turns an empty or non-numeric
             ' cell into 0 instead of throwing.
-            Me.txtTotalQty.Text = CStr(Val(Me.txtTotalQty.Text) + Val(CStr(Me.dgvData.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117664)).Value)))
+            Me.txtTotalQty.Text = CStr(Val(Me.txtTotalQty.Text) + Val(CStr(Me.dgvList.Rows(intRow).Cells(Support.ResourceReader.ReadInt32(117664)).Value)))
         Next
 
-        Me.txtGrandTotal.Text = Format(dblTotalAmt, Support.StringTable2.GetString(9062))
-        If Me.optDiscountBaht.Checked Then
-            Me.txtDiscount.Text = Format(dblDiscAmtTot, Support.StringTable2.GetString(9062))
+        Me.txtTotalAmt.Text = Format(dblTotalAmt, Support.StringTable2.GetString(9062))
+        If Me.chkDiscAmount.Checked Then
+            Me.txtDiscTot.Text = Format(dblDiscAmtTot, Support.StringTable2.GetString(9062))
         Else
-            Me.txtDiscount.Text = Format(dblDiscPercentTot, Support.StringTable2.GetString(9062))
+            Me.txtDiscTot.Text = Format(dblDiscPercentTot, Support.StringTable2.GetString(9062))
         End If
 
         ' A blank bill discount is replaced with a default so the percentage below always has a
         ' value.
-        If Me.txtDiscountPercent.Text = "" Or Me.txtDiscountPercent.Text.Length = Support.ResourceReader.ReadInt32(117680) Then
-            Me.txtDiscountPercent.Text = CStr(Support.ResourceReader.ReadInt32(117684))
+        If Me.txtBillDiscPercent.Text = "" Or Me.txtBillDiscPercent.Text.Length = Support.ResourceReader.ReadInt32(117680) Then
+            Me.txtBillDiscPercent.Text = CStr(Support.ResourceReader.ReadInt32(117684))
         End If
         ' The bill discount applies to the net total left after the line discounts.
-        Me.txtSpecialDiscount.Text = Format(dblNetTot * Val(Me.txtDiscountPercent.Text) / Support.ResourceReader.ReadDouble(117688), Support.StringTable2.GetString(9062))
+        Me.txtBillDiscAmt.Text = Format(dblNetTot * Val(Me.txtBillDiscPercent.Text) / Support.ResourceReader.ReadDouble(117688), Support.StringTable2.GetString(9062))
 
-        Select Case Me.cmbTaxType.SelectedIndex
+        Select Case Me.cmbVatType.SelectedIndex
             Case 0
-                Me.txtVat.Text = Support.StringTable2.GetString(10638)
-                Me.txtNetTotal.Text = Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) + CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062))
+                Me.txtVatTot.Text = Support.StringTable2.GetString(10638)
+                Me.txtGrandTot.Text = Format(dblNetTot - CDbl(Me.txtBillDiscAmt.Text) + CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062))
             Case 1
                 dblVatRate = Support.ResourceReader.ReadDouble(117696)
                 dblVatRate = Support.ResourceReader.ReadDouble(117704) * Val(Me.txtVatRate.Text) / (Support.ResourceReader.ReadDouble(117712) + Val(Me.txtVatRate.Text))
-                Me.txtVat.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * dblVatRate / Support.ResourceReader.ReadDouble(117720), Support.StringTable2.GetString(9062))
-                Me.txtGrandTotal.Text = Format(dblTotalAmt, Support.StringTable2.GetString(9062))
+                Me.txtVatTot.Text = Format((dblNetTot - CDbl(Me.txtBillDiscAmt.Text)) * dblVatRate / Support.ResourceReader.ReadDouble(117720), Support.StringTable2.GetString(9062))
+                Me.txtTotalAmt.Text = Format(dblTotalAmt, Support.StringTable2.GetString(9062))
                 ' In this mode VAT is split out and then added back. The grand total stays at net
                 ' minus bill discount, apart from rounding.
-                dblNet = CDbl(Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) - CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062)))
-                Me.txtNetTotal.Text = Format(dblNet + CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062))
+                dblNet = CDbl(Format(dblNetTot - CDbl(Me.txtBillDiscAmt.Text) - CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062)))
+                Me.txtGrandTot.Text = Format(dblNet + CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062))
             Case 2
-                Me.txtVat.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * Val(Me.txtVatRate.Text) / Support.ResourceReader.ReadDouble(117728), Support.StringTable2.GetString(9062))
-                Me.txtNetTotal.Text = Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text) + CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062))
+                Me.txtVatTot.Text = Format((dblNetTot - CDbl(Me.txtBillDiscAmt.Text)) * Val(Me.txtVatRate.Text) / Support.ResourceReader.ReadDouble(117728), Support.StringTable2.GetString(9062))
+                Me.txtGrandTot.Text = Format(dblNetTot - CDbl(Me.txtBillDiscAmt.Text) + CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062))
             Case 3
                 dblVatFactor = Support.ResourceReader.ReadDouble(117736)
                 dblVatFactor = Val(Me.txtVatRate.Text) / Support.ResourceReader.ReadDouble(117744)
-                Me.txtVat.Text = Format((dblNetTot - CDbl(Me.txtSpecialDiscount.Text)) * dblVatFactor, Support.StringTable2.GetString(9062))
-                Me.txtGrandTotal.Text = Format(dblTotalAmt, Support.StringTable2.GetString(9062))
-                dblNetAmt = CDbl(Format(dblNetTot - CDbl(Me.txtSpecialDiscount.Text), Support.StringTable2.GetString(9062)))
+                Me.txtVatTot.Text = Format((dblNetTot - CDbl(Me.txtBillDiscAmt.Text)) * dblVatFactor, Support.StringTable2.GetString(9062))
+                Me.txtTotalAmt.Text = Format(dblTotalAmt, Support.StringTable2.GetString(9062))
+                dblNetAmt = CDbl(Format(dblNetTot - CDbl(Me.txtBillDiscAmt.Text), Support.StringTable2.GetString(9062)))
                 ' Here VAT is subtracted from the grand total, unlike the other modes.
-                Me.txtNetTotal.Text = Format(dblNetAmt - CDbl(Me.txtVat.Text), Support.StringTable2.GetString(9062))
+                Me.txtGrandTot.Text = Format(dblNetAmt - CDbl(Me.txtVatTot.Text), Support.StringTable2.GetString(9062))
         End Select
     End Sub
 
@@ -92,11 +92,11 @@ Partial Public Class frmReceivedDetail
         ' The lookup flag is set again after the dialog, whatever result it returned.
         Support.AppFlags.IsProductLookup = Support.ResourceReader.ReadInt32(117776) <> 0
         Support.DatabaseModule.UserName = ""
-        Dim blnFocused As Boolean = Me.txtSearch.Focus()
+        Dim blnFocused As Boolean = Me.txtProductCode.Focus()
     End Sub
 
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        Support.SlotHolder062.Invoke(Me)
+        Me.UnLockedBy()
         Support.XericHolder.Invoke(Me)
     End Sub
 

@@ -1,3 +1,4 @@
+Imports Support
 Partial Public Class frmReceivedDetail
     Inherits System.Windows.Forms.Form
 
@@ -5,9 +6,9 @@ Partial Public Class frmReceivedDetail
         Dim productName As String
         Dim productId As Object = grvItem.GetFocusedRowCellValue(grvItemSecColProId)
         ' An open product window is switched to view mode on every key, not just Delete.
-        Dim frm = From c As Form In Support.ReportContext.ActiveDocument.MainWindow.MdiChildren.OfType(Of frmProduct)()
+        Dim frm = From c As Form In frmMDI.MdiChildren.OfType(Of frmProduct)()
         If frm.Count > 0 Then
-            frmProduct.wasSelected(Support.enuFormAction.VIEW)
+            frmProduct.wasSelected(enuFormAction.VIEW)
         End If
         If e.KeyCode = Keys.Delete Then
             If isEditing = True Then
@@ -18,7 +19,7 @@ Partial Public Class frmReceivedDetail
                     grvItem.DeleteSelectedRows()
                 Else
                     productName = grvItem.GetFocusedRowCellValue(grvItemSecColProName)
-                    If dgvData.Visible = False Then
+                    If grvBatch.Visible = False Then
                         Dim result As DialogResult = MessageBox.Show(ResourceStr.deleteMsg + " [" + productName + "]", _
                                               ResourceStr.conDelete, _
                                               MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
@@ -54,9 +55,9 @@ Partial Public Class frmReceivedDetail
         Dim keyPress As TextBox
         If grdItem.Visible = True Then
             ' Any keystroke puts an open product window into new mode.
-            Dim frm = From c As Form In Support.ReportContext.ActiveDocument.MainWindow.MdiChildren.OfType(Of frmProduct)()
+            Dim frm = From c As Form In frmMDI.MdiChildren.OfType(Of frmProduct)()
             If frm.Count > 0 Then
-                frmProduct.wasSelected(Support.enuFormAction.NEW)
+                frmProduct.wasSelected(enuFormAction.NEW)
             End If
             ' Like treats the name box text as the pattern. Copying is skipped when it matches or
             ' when the batch or price editor has focus.

@@ -13,23 +13,23 @@ Partial Public Class frmReceivedDetail
                     ' Changing quantity or price clears both discount cells whenever quantity and
                     ' price are both nonzero, so an old discount is never carried onto a new
                     ' gross.
-                    If dgvData.Rows(e.RowIndex).Cells(colQty.Index).Value <> 0 And dgvData.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value <> 0 Then
-                        dgvData.Rows(e.RowIndex).Cells(colDiscountPercent.Index).Value = 0.0
-                        dgvData.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value = 0.0
+                    If dgDetail.Rows(e.RowIndex).Cells(colQty.Index).Value <> 0 And dgDetail.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value <> 0 Then
+                        dgDetail.Rows(e.RowIndex).Cells(colDiscountPercent.Index).Value = 0.0
+                        dgDetail.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value = 0.0
                     End If
-                    If chkVatInclude.Checked Then
+                    If chkVat.Checked Then
                         ' With VAT checked, a discount amount above quantity times price is reset
                         ' to 0 so the net amount never goes below zero.
-                        If dgvData.Rows(e.RowIndex).Cells(colQty.Index).Value * dgvData.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value < dgvData.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value Then dgvData.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value = 0.0
+                        If dgDetail.Rows(e.RowIndex).Cells(colQty.Index).Value * dgDetail.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value < dgDetail.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value Then dgDetail.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value = 0.0
                     End If
-                    QtyPriceAmo = CDbl(dgvData.Rows(e.RowIndex).Cells(colQty.Index).Value * dgvData.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value)
-                    If chkVatInclude.Checked Then
-                        dgvData.Rows(e.RowIndex).Cells(colPriceAftDiscount.Index).Value = QtyPriceAmo - dgvData.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value
+                    QtyPriceAmo = CDbl(dgDetail.Rows(e.RowIndex).Cells(colQty.Index).Value * dgDetail.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value)
+                    If chkVat.Checked Then
+                        dgDetail.Rows(e.RowIndex).Cells(colPriceAftDiscount.Index).Value = QtyPriceAmo - dgDetail.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value
                     Else
                         ' Example: quantity 4, price 25, discount 10% gives gross 100, discount
                         ' 10, net 90.
-                        DiscAmo = CDbl(QtyPriceAmo * dgvData.Rows(e.RowIndex).Cells(colDiscountPercent.Index).Value / 100)
-                        dgvData.Rows(e.RowIndex).Cells(colPriceAftDiscount.Index).Value = QtyPriceAmo - DiscAmo
+                        DiscAmo = CDbl(QtyPriceAmo * dgDetail.Rows(e.RowIndex).Cells(colDiscountPercent.Index).Value / 100)
+                        dgDetail.Rows(e.RowIndex).Cells(colPriceAftDiscount.Index).Value = QtyPriceAmo - DiscAmo
                     End If
                     ' Totals run after the line net is written so they include it.
                     CalculateReceivedTotals()
@@ -37,17 +37,17 @@ Partial Public Class frmReceivedDetail
                 Case 4
 
                 Case 5
-                    LineAmo = CDbl(dgvData.Rows(e.RowIndex).Cells(colQty.Index).Value * dgvData.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value)
+                    LineAmo = CDbl(dgDetail.Rows(e.RowIndex).Cells(colQty.Index).Value * dgDetail.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value)
                     ' Example: quantity 2, price 50, discount 120 exceeds 100, so discount becomes
                     ' 0 and net is 100.
-                    If dgvData.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value > LineAmo Then dgvData.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value = 0.0
-                    dgvData.Rows(e.RowIndex).Cells(colPriceAftDiscount.Index).Value = LineAmo - dgvData.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value
+                    If dgDetail.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value > LineAmo Then dgDetail.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value = 0.0
+                    dgDetail.Rows(e.RowIndex).Cells(colPriceAftDiscount.Index).Value = LineAmo - dgDetail.Rows(e.RowIndex).Cells(colDiscountAmount.Index).Value
                     CalculateReceivedTotals()
 
                 Case 6
-                    GrossAmo = CDbl(dgvData.Rows(e.RowIndex).Cells(colQty.Index).Value * dgvData.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value)
-                    PctDiscAmo = CDbl(GrossAmo * dgvData.Rows(e.RowIndex).Cells(colDiscountPercent.Index).Value / 100)
-                    dgvData.Rows(e.RowIndex).Cells(colPriceAftDiscount.Index).Value = GrossAmo - PctDiscAmo
+                    GrossAmo = CDbl(dgDetail.Rows(e.RowIndex).Cells(colQty.Index).Value * dgDetail.Rows(e.RowIndex).Cells(colPricePerItem.Index).Value)
+                    PctDiscAmo = CDbl(GrossAmo * dgDetail.Rows(e.RowIndex).Cells(colDiscountPercent.Index).Value / 100)
+                    dgDetail.Rows(e.RowIndex).Cells(colPriceAftDiscount.Index).Value = GrossAmo - PctDiscAmo
                     CalculateReceivedTotals()
 
             End Select
@@ -65,11 +65,11 @@ Partial Public Class frmReceivedDetail
             Case 5
 
             Case 9
-                ValidateAndSave(dgvData.Columns(e.ColumnIndex).Name)
+                ValidateAndSave(dgDetail.Columns(e.ColumnIndex).Name)
 
             Case 10
-                ProcessEntry(dgvData.Columns(e.ColumnIndex).Name)
-                Dim ss As Boolean = dgvData.Focus()
+                ProcessEntry(dgDetail.Columns(e.ColumnIndex).Name)
+                Dim ss As Boolean = dgLot.Focus()
 
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(237274)

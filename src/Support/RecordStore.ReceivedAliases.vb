@@ -3,7 +3,7 @@ Namespace Global.Support
         Partial Public Structure DefaultsRecord
             ''' <summary>
             ''' The names the invoice list and the invoice cover page read: the company whose records the
-            ''' list shows (Current, ProductCode, CurrentId) and the company's own details, which Product holds.
+            ''' list shows (Current, ProductCode, CurrentId, RecordId) and the company's own details, which Product holds.
             ''' </summary>
             Public ReadOnly Property Current As Integer
                 Get
@@ -18,6 +18,12 @@ Namespace Global.Support
             End Property
 
             Public ReadOnly Property CurrentId As Integer
+                Get
+                    Return MasterCompanyId
+                End Get
+            End Property
+
+            Public ReadOnly Property RecordId As Integer
                 Get
                     Return MasterCompanyId
                 End Get
