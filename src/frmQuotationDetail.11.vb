@@ -43,6 +43,6 @@ Partial Public Class frmQuotationDetail
         ' Cleared again so the choice does not carry over to later readers of the shared field.
         DatabaseModule.UserName = ""
 
-        Dim b As Boolean = Holder043.Invoke(cmbOrderNo)
+        Dim b As Boolean = Holder043.Invoke(m_frmAutoComplete)
     End Sub
 End Class

@@ -36,25 +36,25 @@ Partial Public Class frmQuotationDetail
         Dim lateArgs(), copyArgs As Object
         Dim copyBack As Boolean()
 
-        If txtQuotationId.Text = "" Or IsNothing(txtQuotationId.Text) Or Len(txtQuotationId.Text) = ResourceReader.ReadInt32(101296) Then
+        If txtQuotationNo.Text = "" Or IsNothing(txtQuotationNo.Text) Or Len(txtQuotationNo.Text) = ResourceReader.ReadInt32(101296) Then
             MessageBox.Show(StringTable2.GetString(215963), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(101300), MessageBoxButtons), CType(ResourceReader.ReadInt32(101304), MessageBoxIcon))
-            txtQuotationId.Focus()
-        ElseIf txtContactPerson.Text = "" Or IsNothing(txtContactPerson.Text) Or Len(txtContactPerson.Text) = ResourceReader.ReadInt32(101316) Then
+            txtQuotationNo.Focus()
+        ElseIf txtContactName.Text = "" Or IsNothing(txtContactName.Text) Or Len(txtContactName.Text) = ResourceReader.ReadInt32(101316) Then
             MessageBox.Show(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(101320), MessageBoxButtons), CType(ResourceReader.ReadInt32(101324), MessageBoxIcon))
-            txtContactPerson.Focus()
-        ElseIf dgvData.RowCount = ResourceReader.ReadInt32(101328) Then
+            cmbContact.Focus()
+        ElseIf dgvItems.RowCount = ResourceReader.ReadInt32(101328) Then
             MessageBox.Show(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(101332), MessageBoxButtons), CType(ResourceReader.ReadInt32(101336), MessageBoxIcon))
-            btnSearchProduct.Focus()
+            btnAddItem.Focus()
         Else
-            lastRow = dgvData.RowCount - ResourceReader.ReadInt32(101344)
+            lastRow = dgvItems.RowCount - ResourceReader.ReadInt32(101344)
             For rowIndex = ResourceReader.ReadInt32(101340) To lastRow
-                If dgvData.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101348)).Value = "" Or IsNothing(dgvData.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101356)).Value) Then
+                If dgvItems.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101348)).Value = "" Or IsNothing(dgvItems.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101356)).Value) Then
                     MessageBox.Show(StringTable2.GetString(125474) & CStr(rowIndex + ResourceReader.ReadInt32(101360)) & StringTable2.GetString(125501), StringTable2.GetString(125612), CType(ResourceReader.ReadInt32(101364), MessageBoxButtons), CType(ResourceReader.ReadInt32(101368), MessageBoxIcon))
                     Return
                 End If
-                If dgvData.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101372)).Value = StringTable2.GetString(124548) Then
-                    DatabaseModule.SqlText = StringTable2.GetString(125639) & UCase(Trim(dgvData.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101380)).Value.ToString())) & StringTable2.GetString(232)
-                    If _dataBase.DuplicateName(DatabaseModule.SqlText) Then
+                If dgvItems.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101372)).Value = StringTable2.GetString(124548) Then
+                    DatabaseModule.SqlText = StringTable2.GetString(125639) & UCase(Trim(dgvItems.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101380)).Value.ToString())) & StringTable2.GetString(232)
+                    If _dataBase.RecordExists(DatabaseModule.SqlText) Then
                         MessageBox.Show(StringTable2.GetString(125474) & CStr(rowIndex + ResourceReader.ReadInt32(101384)) & StringTable2.GetString(125773), StringTable2.GetString(125612), CType(ResourceReader.ReadInt32(101388), MessageBoxButtons), CType(ResourceReader.ReadInt32(101392), MessageBoxIcon))
                         Return
                     End If
@@ -62,15 +62,15 @@ Partial Public Class frmQuotationDetail
             Next
 
             lookupSql = StringTable2.GetString(93390) & Val(cmbCustomer.Tag)
-            If _dataBase.CheckDuplicateID(lookupSql) = ResourceReader.ReadInt32(101400) Then cmbCustomer.Tag = ResourceReader.ReadInt32(101404)
-            lookupSql = StringTable2.GetString(93499) & Val(txtContactPerson.Tag)
-            If _dataBase.CheckDuplicateID(lookupSql) = ResourceReader.ReadInt32(101408) Then txtContactPerson.Tag = ResourceReader.ReadInt32(101412)
+            If _dataBase.GetIntegerValue(lookupSql) = ResourceReader.ReadInt32(101400) Then cmbCustomer.Tag = ResourceReader.ReadInt32(101404)
+            lookupSql = StringTable2.GetString(93499) & Val(txtContactName.Tag)
+            If _dataBase.GetIntegerValue(lookupSql) = ResourceReader.ReadInt32(101408) Then txtContactName.Tag = ResourceReader.ReadInt32(101412)
 
-            Dim enteredNumber As String = Trim(txtQuotationId.Text)
+            Dim enteredNumber As String = Trim(txtQuotationNo.Text)
             Dim stringsType As Type = GetType(Strings)
             Dim methodName As String = StringTable2.GetString(20787)
             lateArgs = New Object(0) {}
-            numberBox = txtQuotationId
+            numberBox = txtQuotationNo
             lateArgs(0) = numberBox.Tag
             copyArgs = lateArgs
             copyBack = New Boolean(0) {}
@@ -79,8 +79,8 @@ Partial Public Class frmQuotationDetail
             If copyBack(0) Then numberBox.Tag = copyArgs(0)
 
             If enteredNumber <> storedNumber Then
-                DatabaseModule.SqlText = StringTable2.GetString(216016) & UCase(txtQuotationId.Text) & StringTable2.GetString(232)
-                If _dataBase.CheckDuplicateID(DatabaseModule.SqlText) > ResourceReader.ReadInt32(101448) Then
+                DatabaseModule.SqlText = StringTable2.GetString(216016) & UCase(txtQuotationNo.Text) & StringTable2.GetString(232)
+                If _dataBase.GetRecordCount(DatabaseModule.SqlText) > ResourceReader.ReadInt32(101448) Then
                     Dim loadExisting As Integer
                     If Not chkOverwrite.Enabled OrElse Not chkOverwrite.Checked Then
                         loadExisting = ResourceReader.ReadInt32(101452)
@@ -90,15 +90,15 @@ Partial Public Class frmQuotationDetail
                     If loadExisting <> 0 Then
                         LoadQuotationDetail()
                     Else
-                        MessageBox.Show(StringTable2.GetString(216200) & UCase(txtQuotationId.Text) & StringTable2.GetString(20997), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(101460), MessageBoxButtons), CType(ResourceReader.ReadInt32(101464), MessageBoxIcon))
-                        txtQuotationId.Focus()
+                        MessageBox.Show(StringTable2.GetString(216200) & UCase(txtQuotationNo.Text) & StringTable2.GetString(20997), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(101460), MessageBoxButtons), CType(ResourceReader.ReadInt32(101464), MessageBoxIcon))
+                        txtQuotationNo.Focus()
                         Return
                     End If
                 End If
             End If
 
             SaveQuotationDetail()
-            tabDataMain.SelectedTab = tabItemData
+            tabMain.SelectedTab = tabItems
             Me.SaveQuotation(sender, e)
         End If
     End Sub

@@ -9,12 +9,12 @@ Partial Public Class frmQuotationDetail
 
         ' Column 1 of every row except the last is joined in order. Every included row needs a
         ' value in that cell, since a missing one fails on ToString.
-        For i As Byte = 0 To dgvData.RowCount - 2
+        For i As Byte = 0 To grdBatch.RowCount - 2
             ' The last included row is appended without the separator that earlier rows get.
-            If (i = dgvData.Rows.Count - 2) = False Then
-                D = D & dgvData.Rows(i).Cells(1).Value.ToString & ""
+            If (i = grdBatch.Rows.Count - 2) = False Then
+                D = D & grdBatch.Rows(i).Cells(1).Value.ToString & ""
             Else
-                D = D & dgvData.Rows(i).Cells(1).Value.ToString
+                D = D & grdBatch.Rows(i).Cells(1).Value.ToString
             End If
         Next
 
@@ -26,7 +26,7 @@ Partial Public Class frmQuotationDetail
                                                     "[Quotation] Q WHERE Q.ID=" & CStr(RecordStore.Product.ID)
         Dim Length As Byte
         Dim B, C, D As String
-        Dim DT2 As DataTable = _dataBase.SetupFormat(DatabaseModule.SqlText, "", "", "", "")
+        Dim DT2 As DataTable = General.FillDt(_dataBase, DatabaseModule.SqlText, "", "", "", "")
         ' Rows(0) requires a quotation with RecordStore.Product.ID, and an empty result fails
         ' here.
         C = DT2.Rows(0)(0).ToString
@@ -71,18 +71,18 @@ Partial Public Class frmQuotationDetail
         Me.Close()
     End Sub
     Private Sub OnCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If CheckBox2.Checked Then dgvData.Columns("").Visible = True Else dgvData.Columns("").Visible = False
+        If CheckBox2.Checked Then grdBatch.Columns("").Visible = True Else grdBatch.Columns("").Visible = False
         Call CalculateTotals()
     End Sub
 
     Private Sub OnOptionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' For either state of CheckBox10, exactly one of the two columns is visible.
         If CheckBox10.Checked = True Then
-            dgvData.Columns("").Visible = True
-            dgvData.Columns("").Visible = False
+            grdBatch.Columns("").Visible = True
+            grdBatch.Columns("").Visible = False
         Else
-            dgvData.Columns("").Visible = False
-            dgvData.Columns("").Visible = True
+            grdBatch.Columns("").Visible = False
+            grdBatch.Columns("").Visible = True
         End If
 
 

@@ -9,14 +9,14 @@ Partial Public Class frmQuotationDetail
     ''' An empty grid only shows a message and returns focus to item entry; no report is built.
     ''' </summary>
     Private Sub SaveQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
-        If Me.dgvData.RowCount = 0 Then
+        If Me.detailGrid.RowCount = 0 Then
             MessageBox.Show(mmsgRsPleaseSaved, ApplicationTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Me.txtSearch.Focus()
+            Me.txtItemCode.Focus()
         Else
             Try
                 ' The customer name is trimmed and single quotes are stripped from the control
                 ' itself before any layout runs, so the edited text stays on the form.
-                Me.txtCustomerName.Text = Trim(Me.txtCustomerName.Text).Replace("'", "")
+                Me.cboCustomerName.Text = Trim(Me.cboCustomerName.Text).Replace("'", "")
                 ' Only indexes 0 to 3 build a report. Any other index, such as -1 with nothing
                 ' selected, still switches to the preview tab and leaves the viewer's document
                 ' unchanged.
@@ -29,35 +29,35 @@ Partial Public Class frmQuotationDetail
                         ' Run must finish before Document is read, or the viewer gets no pages.
                         ' Zoom 1.0 is 100%.
                         objReport.Run()
-                        Me.viewer1.Document = objReport.Document
-                        Me.viewer1.ReportViewer.Zoom = 1.0F
+                        Me.arvSpreeViewer.Document = objReport.Document
+                        Me.arvSpreeViewer.ReportViewer.Zoom = 1.0F
                     Case 1
                         Dim objReport As arQuotationA401
 
                         objReport = New arQuotationA401
 
                         objReport.Run()
-                        Me.viewer1.Document = objReport.Document
-                        Me.viewer1.ReportViewer.Zoom = 1.0F
+                        Me.arvSpreeViewer.Document = objReport.Document
+                        Me.arvSpreeViewer.ReportViewer.Zoom = 1.0F
                     Case 2
                         Dim objReport As arQuotationA402
 
                         objReport = New arQuotationA402
 
                         objReport.Run()
-                        Me.viewer1.Document = objReport.Document
-                        Me.viewer1.ReportViewer.Zoom = 1.0F
+                        Me.arvSpreeViewer.Document = objReport.Document
+                        Me.arvSpreeViewer.ReportViewer.Zoom = 1.0F
                     Case 3
                         Dim objReport As arQuotationA403
 
                         objReport = New arQuotationA403
 
                         objReport.Run()
-                        Me.viewer1.Document = objReport.Document
-                        Me.viewer1.ReportViewer.Zoom = 1.0F
+                        Me.arvSpreeViewer.Document = objReport.Document
+                        Me.arvSpreeViewer.ReportViewer.Zoom = 1.0F
                 End Select
 
-                Me.tabDataMain.SelectedTab = Me.tabItemPrint
+                Me.tabQuotation.SelectedTab = Me.tabPagePreview
             Catch Ex As Exception
                 MessageBox.Show(Ex.Message, ApplicationTitle, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             End Try
@@ -70,7 +70,7 @@ Partial Public Class frmQuotationDetail
 
         DatabaseModule.Caption = mconQueryNone
 
-        objChanged = ReportContext.ActiveDocument.Instance.ShowDialog()
+        objChanged = ReportContext.ActiveDocument.QueryDialog.ShowDialog()
 
         ' The list is rebound only when the reader is open after the dialog; otherwise it keeps
         ' its current items.
@@ -117,7 +117,7 @@ Partial Public Class frmQuotationDetail
     Private Sub ShowQuotationRange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpDateQuotation.ValueChanged, dtpDateDue.ValueChanged
         ' CDate parses the pickers' text in the current culture and throws if it cannot. The day
         ' count runs from the From date to the To date.
-        Me.lblValidDays.Text = StringDateHelpers.FormatDayDifference(CDate(Me.dtpDateQuotation.Text), CDate(Me.dtpDateDue.Text))
+        Me.lblDayCount.Text = StringDateHelpers.FormatDayDifference(CDate(Me.dtpFromDate.Text), CDate(Me.dtpToDate.Text))
     End Sub
 
     Private Sub FilterIntegerKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -135,7 +135,7 @@ Partial Public Class frmQuotationDetail
 
         DatabaseModule.Caption = "Price List"
 
-        objChanged = ReportContext.ActiveDocument.Instance.ShowDialog()
+        objChanged = ReportContext.ActiveDocument.QueryDialog.ShowDialog()
 
         If DatabaseModule.IsReaderOpen Then
             Dim strSQL As String
@@ -174,11 +174,11 @@ Partial Public Class frmQuotationDetail
         ' This is an exact, case-sensitive match. Save and Print are always opposite, so empty
         ' text enables Print.
         If cboPriceList.Text = "Standard" Then
-            Me.btnSave.Enabled = True
-            Me.btnPreview.Enabled = False
+            Me.cmdSave.Enabled = True
+            Me.cmdPrint.Enabled = False
         Else
-            Me.btnSave.Enabled = False
-            Me.btnPreview.Enabled = True
+            Me.cmdSave.Enabled = False
+            Me.cmdPrint.Enabled = True
         End If
     End Sub
 
@@ -209,11 +209,11 @@ Partial Public Class frmQuotationDetail
 
     Private Sub ApplyVisibilityRules(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Me.chkShowVat.Checked Then
-            Me.dgvData.Columns("VatPercent").Visible = True
-            Me.dgvData.Columns("VatAmount").Visible = True
+            Me.detailGrid.Columns("VatPercent").Visible = True
+            Me.detailGrid.Columns("VatAmount").Visible = True
         Else
-            Me.dgvData.Columns("VatPercent").Visible = False
-            Me.dgvData.Columns("VatAmount").Visible = False
+            Me.detailGrid.Columns("VatPercent").Visible = False
+            Me.detailGrid.Columns("VatAmount").Visible = False
         End If
         ' Totals are recalculated on every toggle, after the VAT columns' visibility is set.
         CalculateTotals()

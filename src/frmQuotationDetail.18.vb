@@ -110,19 +110,19 @@ Partial Public Class frmQuotationDetail
 
     Private Sub RecalculateTotal(ByVal sender As Object, ByVal e As System.EventArgs)
         ' CDate throws if either picker's text cannot be read as a date.
-        lblValidDays.Text = StringDateHelpers.FormatDayDifference(CDate(dtpDateQuotation.Text), CDate(dtpDateDue.Text))
+        txtDayDifference.Text = StringDateHelpers.FormatDayDifference(CDate(dtpFromDate.Text), CDate(dtpToDate.Text))
     End Sub
 
     Private Sub ValidateCurrentRow(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim hasNoRows As Boolean = dgvData.RowCount = 0
+        Dim hasNoRows As Boolean = grdItems.RowCount = 0
         ' With no rows, the column's lock state is left unchanged.
         If hasNoRows Then
         Else
             hasNoRows = chkLockColumn.Checked
             If hasNoRows Then
-                dgvData.Columns("").ReadOnly = True
+                grdItems.Columns("").ReadOnly = True
             Else
-                dgvData.Columns("").ReadOnly = False
+                grdItems.Columns("").ReadOnly = False
             End If
         End If
     End Sub

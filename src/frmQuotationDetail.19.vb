@@ -40,7 +40,7 @@ Partial Public Class frmQuotationDetail
             Support.EditableFlagSetter.Invoke(ctlExtra2, Support.ResourceReader.ReadInt32(103680) <> 0)
             Support.EditableFlagSetter.Invoke(txtField4, Support.ResourceReader.ReadInt32(103684) <> 0)
             Support.EditableFlagSetter.Invoke(txtField5, Support.ResourceReader.ReadInt32(103688) <> 0)
-            Dim grid As DataGridViewX = dgvData
+            Dim grid As DataGridViewX = dgvItemList
             ' The three columns are looked up by name through entries 9027, 18436 and 18595.
             ' Each one gets its own flag, so their states can differ from one another and from
             ' the text fields.
@@ -78,7 +78,7 @@ Partial Public Class frmQuotationDetail
             Support.EditableFlagSetter.Invoke(ctlExtra2, Support.ResourceReader.ReadInt32(103748) <> 0)
             Support.EditableFlagSetter.Invoke(txtField4, Support.ResourceReader.ReadInt32(103752) <> 0)
             Support.EditableFlagSetter.Invoke(txtField5, Support.ResourceReader.ReadInt32(103756) <> 0)
-            Dim grid As DataGridViewX = dgvData
+            Dim grid As DataGridViewX = dgvItemList
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103760) <> 0)
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103764) <> 0)
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103768) <> 0)

@@ -20,9 +20,9 @@ Partial Public Class frmQuotationDetail
     End Sub
 
     Private Sub MoveRowUp(sender As Object, e As EventArgs) Handles btnMoveUp.Click, MoveUpButton.Click
-        If dgvData.RowCount = Support.ResourceReader.ReadInt32(103848) Then Exit Sub
+        If dgvItem.RowCount = Support.ResourceReader.ReadInt32(103848) Then Exit Sub
         Try
-            With dgvData
+            With dgvItem
                 Dim rowIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103852)).RowIndex)
                 If rowIndex = Support.ResourceReader.ReadInt32(103856) Then Exit Sub
                 Dim columnIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103860)).ColumnIndex)
@@ -41,9 +41,9 @@ Partial Public Class frmQuotationDetail
     End Sub
 
     Private Sub MoveRowDown(sender As Object, e As EventArgs) Handles btnMoveDown.Click, MoveDownButton.Click
-        If dgvData.RowCount = Support.ResourceReader.ReadInt32(103876) Then Exit Sub
+        If dgvItem.RowCount = Support.ResourceReader.ReadInt32(103876) Then Exit Sub
         Try
-            With dgvData
+            With dgvItem
                 Dim rowIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103880)).RowIndex)
                 If rowIndex = .Rows.Count - Support.ResourceReader.ReadInt32(103884) Then Exit Sub
                 Dim columnIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103888)).ColumnIndex)
@@ -60,13 +60,13 @@ Partial Public Class frmQuotationDetail
 
     Private Sub OnTabSelectionChanged(sender As Object, e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs) Handles tabDataMain.SelectedTabChanged
         ' Tab indexes other than 0, 1 and 2 leave both indicators unchanged.
-        Select Case tabDataMain.SelectedTabIndex
+        Select Case superTabControl.SelectedTabIndex
             Case 0
-                busyIndicator.IsRunning = Support.ResourceReader.ReadInt32(103904) <> 0
-                busyIndicator3.IsRunning = Support.ResourceReader.ReadInt32(103908) <> 0
+                busyIndicator.IsBusy = Support.ResourceReader.ReadInt32(103904) <> 0
+                busyIndicator3.IsBusy = Support.ResourceReader.ReadInt32(103908) <> 0
             Case 1, 2
-                busyIndicator.IsRunning = Support.ResourceReader.ReadInt32(103912) <> 0
-                busyIndicator3.IsRunning = Support.ResourceReader.ReadInt32(103916) <> 0
+                busyIndicator.IsBusy = Support.ResourceReader.ReadInt32(103912) <> 0
+                busyIndicator3.IsBusy = Support.ResourceReader.ReadInt32(103916) <> 0
         End Select
     End Sub
 End Class

@@ -55,14 +55,14 @@ Partial Public Class frmQuotationDetail
         Call InitializeProductCombo()
         _documentTypeComboBox.SelectedIndex = RecordStore.Defaults.DocumentTypeIndex
         ' Delete stays disabled unless the form is in edit mode and AllowEdit is True.
-        DeleteButton.Enabled = False
-        txtQuotationId.ReadOnly = True
+        btnDelete.Enabled = False
+        txtQuotationNo.ReadOnly = True
         txtQuotationDate.ReadOnly = True
 
         Dim autoCompleteList As AutoCompleteStringCollection
         Dim toolTip As New ToolTip()
-        toolTip.SetToolTip(btnPreview, "")
-        toolTip.SetToolTip(btnPreview, "")
+        toolTip.SetToolTip(btnPrint, "")
+        toolTip.SetToolTip(btnPrint, "")
         toolTip.SetToolTip(MoveUpButton, "")
         toolTip.SetToolTip(MoveDownButton, "")
 
@@ -72,7 +72,7 @@ Partial Public Class frmQuotationDetail
             If AppFlags.AllowEdit = True Then
                 btnSave.Visible = True
                 btnSave.Enabled = True
-                DeleteButton.Enabled = True
+                btnDelete.Enabled = True
             Else
                 With frmQuotationMain
                     ' CLng throws if the focused cell's text is not numeric or falls outside the
@@ -82,7 +82,7 @@ Partial Public Class frmQuotationDetail
                 Me.Refresh()
                 btnSave.Visible = True
                 btnSave.Enabled = False
-                DeleteButton.Enabled = False
+                btnDelete.Enabled = False
             End If
         Else
             With frmQuotationMain
@@ -169,7 +169,7 @@ Partial Public Class frmQuotationDetail
         holder.Control.Controls.Add(_documentTypeComboBox)
         holder.Id = 0
         ' Index 0 puts the selector before the viewer's own tools.
-        viewer1.Toolbar.Tools.Insert(0, holder)
+        ReportViewer.Toolbar.Tools.Insert(0, holder)
     End Sub
 
 #End Region

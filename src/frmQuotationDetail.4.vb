@@ -13,19 +13,19 @@ Partial Public Class frmQuotationDetail
     Private Sub SetupToolbar()
         ' RemoveAt shifts later items down, so this second index counts positions after the first
         ' removal. Swapping these two lines would remove a different button.
-        Me.viewer1.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(97736))
-        Me.viewer1.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(97740))
+        Me.secQuotationDetail.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(97736))
+        Me.secQuotationDetail.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(97740))
 
         Dim tlbPdf As ToolStripButton = New ToolStripButton(StringTable2.GetString(84775))
         Dim tlbExcel As ToolStripButton
         ' The icon is loaded only when the file is present, because Image.FromFile throws on a
         ' missing file. Without the file, the button shows only its text.
         If File.Exists(DatabaseModule.MessageText & StringTable2.GetString(84804)) Then tlbPdf.Image = Image.FromFile(DatabaseModule.MessageText & StringTable2.GetString(84804))
-        Me.viewer1.Toolbar.ToolStrip.Items.Add(tlbPdf)
+        Me.secQuotationDetail.Toolbar.ToolStrip.Items.Add(tlbPdf)
         AddHandler tlbPdf.Click, AddressOf ExportToPdf
 
         tlbExcel = New ToolStripButton(StringTable2.GetString(84827))
-        Me.viewer1.Toolbar.ToolStrip.Items.Add(tlbExcel)
+        Me.secQuotationDetail.Toolbar.ToolStrip.Items.Add(tlbExcel)
         If File.Exists(DatabaseModule.MessageText & StringTable2.GetString(84856)) Then tlbExcel.Image = Image.FromFile(DatabaseModule.MessageText & StringTable2.GetString(84856))
         ' Excel button visibility depends on whether quiet mode matches the configured flag.
         If AppFlags.IsQuietMode = (ResourceReader.ReadInt32(97744) <> 0) Then
@@ -35,7 +35,7 @@ Partial Public Class frmQuotationDetail
         End If
         AddHandler tlbExcel.Click, AddressOf ExportToExcel
 
-        With Me.viewer1
+        With Me.secQuotationDetail
             .TableOfContents.Enabled = (ResourceReader.ReadInt32(97756) <> 0)
         End With
     End Sub
@@ -43,7 +43,7 @@ Partial Public Class frmQuotationDetail
 
     Private Sub ExportToPdf(sender As System.Object, e As System.EventArgs)
         ' Unapproved quotations return silently here, with no message to the user.
-        If Me.cmbQStatus.SelectedValue = enmStatus.UnApprove Then Exit Sub
+        If Me.cmbStatusid.SelectedValue = enmStatus.UnApprove Then Exit Sub
 
         Dim opdf As PdfExport
         Try
@@ -61,7 +61,7 @@ Partial Public Class frmQuotationDetail
                 Exit Sub
             End If
             Dim foldernm As String = savePdf.FileName
-            opdf.Export(viewer1.Document, foldernm)
+            opdf.Export(secQuotationDetail.Document, foldernm)
             ' This opens the saved file in its associated program. If that fails, the file has
             ' already been written and the error goes to the message box below.
             Dim p As Process = System.Diagnostics.Process.Start(foldernm)
@@ -72,7 +72,7 @@ Partial Public Class frmQuotationDetail
     End Sub
 
     Private Sub ExportToExcel(sender As System.Object, e As System.EventArgs)
-        If Me.cmbQStatus.SelectedValue = enmStatus.UnApprove Then Exit Sub
+        If Me.cmbStatusid.SelectedValue = enmStatus.UnApprove Then Exit Sub
 
         Dim opdf As PdfExport
         Dim oXls As XlsExport
@@ -94,7 +94,7 @@ Partial Public Class frmQuotationDetail
             Dim foldernm As String = savePdf.FileName
             oXlsExport = New XlsExport
             oXls = New XlsExport
-            oXls.Export(viewer1.Document, foldernm)
+            oXls.Export(secQuotationDetail.Document, foldernm)
             Dim p As Process = System.Diagnostics.Process.Start(foldernm)
         Catch excp As Exception
             MessageBox.Show(excp.Message, StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -103,14 +103,14 @@ Partial Public Class frmQuotationDetail
 
 
     Private Sub PopulateFormFields()
-        Me.txtNetTotal.Text = StringTable2.GetString(10638)
+        Me.txtSubTotal.Text = StringTable2.GetString(10638)
         Me.txtDiscount.Text = StringTable2.GetString(10638)
-        Me.txtVatRate.Text = StringTable2.GetString(12928)
-        Me.txtVat.Text = StringTable2.GetString(10638)
+        Me.txtTaxPercent.Text = StringTable2.GetString(12928)
+        Me.txtTaxAmount.Text = StringTable2.GetString(10638)
         Me.txtFreight.Text = StringTable2.GetString(10638)
-        Me.txtGrandTotal.Text = StringTable2.GetString(10638)
+        Me.txtNetAmount.Text = StringTable2.GetString(10638)
         DatabaseModule.LoadSettings()
-        Me.txtQuotationId.Text = CStr(RecordStore.Defaults.QuotationNo)
+        Me.txtQuotationNo.Text = CStr(RecordStore.Defaults.QuotationNo)
 
         With Me.cbSalesPerson
             .Items.Add(StringTable2.GetString(14250))
@@ -120,7 +120,7 @@ Partial Public Class frmQuotationDetail
         ' SelectedIndex must stay within the items just added, or the combo box throws.
         Me.cbSalesPerson.SelectedIndex = ResourceReader.ReadInt32(97800)
 
-        With Me.cmbPaymentType
+        With Me.cmbPaymentTerms
             .Items.Add(StringTable2.GetString(14308))
             .Items.Add(StringTable2.GetString(14329))
             .Items.Add(StringTable2.GetString(14348))
@@ -128,7 +128,7 @@ Partial Public Class frmQuotationDetail
         End With
         ' This default must be between 0 and 3 (or -1 for no selection) to match the four terms
         ' added above.
-        Me.cmbPaymentType.SelectedIndex = RecordStore.Defaults.PaymentTermIndex
+        Me.cmbPaymentTerms.SelectedIndex = RecordStore.Defaults.PaymentTermIndex
 
         With Me.cbCurrency
             .Items.Add(StringTable2.GetString(61469))
@@ -136,27 +136,27 @@ Partial Public Class frmQuotationDetail
         End With
         Me.cbCurrency.SelectedIndex = ResourceReader.ReadInt32(97804)
 
-        _comboBoxData.PopulateComboBox(Me.cmbContactPerson, StringTable2.GetString(205785), StringTable2.GetString(183666), StringTable2.GetString(183647))
+        _comboBoxData.FillCombo(Me.cmbContactPerson, StringTable2.GetString(205785), StringTable2.GetString(183666), StringTable2.GetString(183647))
 
-        Me.txtCustomerName.Tag = ResourceReader.ReadInt32(97808)
+        Me.txtCustomernm.Tag = ResourceReader.ReadInt32(97808)
         Me.txtEnquiryNo.Tag = ResourceReader.ReadInt32(97812)
-        Me.cmbQStatus.Tag = ResourceReader.ReadInt32(97816)
+        Me.txtStatus.Tag = ResourceReader.ReadInt32(97816)
 
         ' In VB, a Nothing string compares equal to "", so a missing default also clears the
         ' remarks.
         If RecordStore.Defaults.Remarks <> "" Then
-            Me.txtRemark.Text = "" & RecordStore.Defaults.Remarks
+            Me.txtInternelRemarks.Text = "" & RecordStore.Defaults.Remarks
         Else
-            Me.txtRemark.Text = ""
+            Me.txtInternelRemarks.Text = ""
         End If
 
         ' The result keeps the current time of day. For example, with ValidityDays = 30, opening
         ' the quotation on the 1st at 10:00 sets the 31st at 10:00.
-        Me.dtpDateDue.Value = Now.AddDays(RecordStore.Defaults.ValidityDays)
+        Me.dtValidTill.Value = Now.AddDays(RecordStore.Defaults.ValidityDays)
         ' This must run after dtValidTill is set, because it reads that value.
-        Me.lblValidDays.Text = StringDateHelpers.FormatDayDifference(CDate(Me.dtpDateQuotation.Value), CDate(Me.dtpDateDue.Value))
-        Me.cmbQStatus.Text = DatabaseModule.GetRecordText(RecordStore.Defaults.StatusId)
-        Me.cmbQStatus.Tag = RecordStore.Defaults.StatusId
+        Me.lblValidDays.Text = StringDateHelpers.FormatDayDifference(CDate(Me.dtQuotationDate.Value), CDate(Me.dtValidTill.Value))
+        Me.txtStatus.Text = DatabaseModule.GetRecordText(RecordStore.Defaults.StatusId)
+        Me.txtStatus.Tag = RecordStore.Defaults.StatusId
     End Sub
 
 End Class

@@ -3,6 +3,7 @@ Imports DevComponents.DotNetBar.Controls
 Partial Class frmQuotationDetail
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents grid As DataGridViewX
     Friend WithEvents chkActivePY As CheckBox
 
     ''' <summary>
@@ -10,7 +11,7 @@ Partial Class frmQuotationDetail
     ''' must run after the grid and the checkbox exist.
     ''' </summary>
     Private Sub InitializeDetailGrid()
-        With dgvData
+        With grid
             .AllowUserToAddRows = False
             .AllowUserToDeleteRows = False
             .AllowUserToOrderColumns = False
@@ -18,7 +19,7 @@ Partial Class frmQuotationDetail
             .AllowUserToResizeRows = False
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect
             .MultiSelect = False
-            .Font = New Font(gs_GridFont, gi_GridFontSize)
+            .Font = New Font(gs_GridFont, Globals.gi_GridFontSize)
             .RowTemplate.Height = 25
             ' Minimum equal to the template height keeps every row at 25.
             .RowTemplate.MinimumHeight = 25
@@ -30,7 +31,7 @@ Partial Class frmQuotationDetail
             With .ColumnHeadersDefaultCellStyle
                 .BackColor = Color.LightSteelBlue
                 .SelectionForeColor = Color.Black
-                .Font = New Font(gs_GridFont, gi_GridFontSize, FontStyle.Bold)
+                .Font = New Font(gs_GridFont, Globals.gi_GridFontSize, FontStyle.Bold)
             End With
             .DefaultCellStyle.SelectionBackColor = Color.Empty
         End With
@@ -52,7 +53,7 @@ Partial Class frmQuotationDetail
         Dim purchase_price As New DataGridViewTextBoxColumn()
         ' Columns are named only after this call; the lookups by name at the end of this method
         ' depend on those names being set first.
-        dgvData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {ID, ProductCodeColumn, ProductNameColumn, PriceColumn, DiscountColumn, VATTypeColumn, price_pro, NumProductsColumn, price_wo_vat, RemoveActivityButtonColumn, RemoveActivityCopy, SubTotalColumn, VATColumn, in_house, purchase_price})
+        grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {ID, ProductCodeColumn, ProductNameColumn, PriceColumn, DiscountColumn, VATTypeColumn, price_pro, NumProductsColumn, price_wo_vat, RemoveActivityButtonColumn, RemoveActivityCopy, SubTotalColumn, VATColumn, in_house, purchase_price})
 
         ID.Name = "ID"
         ID.HeaderText = "ID"
@@ -181,7 +182,7 @@ Partial Class frmQuotationDetail
 
         Dim CopyButtonColumn As New DataGridViewButtonXColumn()
         ' Added after AddRange, so this is always the last column.
-        dgvData.Columns.Add(CopyButtonColumn)
+        grid.Columns.Add(CopyButtonColumn)
         CopyButtonColumn.HeaderText = gs_PurPrice & "_W@OVAT"
         CopyButtonColumn.Text = "Copy"
         CopyButtonColumn.Name = "Copy"
@@ -196,7 +197,7 @@ Partial Class frmQuotationDetail
         ' rule: checked opens unit price and locks the total without VAT, unchecked does the
         ' reverse.
         If chkActivePY.Checked Then
-            With dgvData
+            With grid
                 .Columns(gs_UnitPrice).ReadOnly = False
                 ' Columns(gs_Discount) resolves to the first column with that name,
                 ' DiscountColumn, and both branches leave it editable.
@@ -204,7 +205,7 @@ Partial Class frmQuotationDetail
                 .Columns(gs_TotalWOVAT).ReadOnly = True
             End With
         Else
-            With dgvData
+            With grid
                 .Columns(gs_UnitPrice).ReadOnly = True
                 .Columns(gs_Discount).ReadOnly = False
                 .Columns(gs_TotalWOVAT).ReadOnly = False

@@ -62,22 +62,22 @@ Partial Public Class frmQuotationDetail
         If itemType = StringTable2.GetString(109562) Then
             ' The row-count limit applies only in quiet mode. Otherwise a line is always added.
             If AppFlags.IsQuietMode Then
-                If If(dgvData.RowCount < ResourceReader.ReadInt32(100024), 1, 0) = ResourceReader.ReadInt32(100028) Then
+                If If(dgvQuotationItems.RowCount < ResourceReader.ReadInt32(100024), 1, 0) = ResourceReader.ReadInt32(100028) Then
                     MessageBox.Show(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(100032), MessageBoxButtons), CType(ResourceReader.ReadInt32(100036), MessageBoxIcon))
                     Exit Sub
                 End If
             End If
 
-            Dim newRowIndex As Integer = dgvData.Rows.Add()
+            Dim newRowIndex As Integer = dgvQuotationItems.Rows.Add()
             ' Each cell is located by counting back from Rows.Count rather than by newRowIndex.
-            dgvData.Rows(dgvData.Rows.Count - ResourceReader.ReadInt32(100040)).Cells(ResourceReader.ReadInt32(100044)).Value = StringTable2.GetString(124548)
-            dgvData.Rows(dgvData.Rows.Count - ResourceReader.ReadInt32(100048)).Cells(ResourceReader.ReadInt32(100052)).Value = ResourceReader.ReadDouble(100056)
-            dgvData.Rows(dgvData.Rows.Count - ResourceReader.ReadInt32(100064)).Cells(ResourceReader.ReadInt32(100068)).Value = ResourceReader.ReadDouble(100072)
-            dgvData.Rows(dgvData.Rows.Count - ResourceReader.ReadInt32(100080)).Cells(ResourceReader.ReadInt32(100084)).Value = ResourceReader.ReadDouble(100088)
-            dgvData.Rows(dgvData.Rows.Count - ResourceReader.ReadInt32(100096)).Cells(ResourceReader.ReadInt32(100100)).Value = ResourceReader.ReadDouble(100104)
-            dgvData.Rows(dgvData.Rows.Count - ResourceReader.ReadInt32(100112)).Cells(ResourceReader.ReadInt32(100116)).Value = ResourceReader.ReadDouble(100120)
-            dgvData.Rows(dgvData.Rows.Count - ResourceReader.ReadInt32(100128)).Cells(ResourceReader.ReadInt32(100132)).Value = ResourceReader.ReadDouble(100136)
-            dgvData.Rows(dgvData.Rows.Count - ResourceReader.ReadInt32(100144)).Cells(ResourceReader.ReadInt32(100148)).Value = ""
+            dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100040)).Cells(ResourceReader.ReadInt32(100044)).Value = StringTable2.GetString(124548)
+            dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100048)).Cells(ResourceReader.ReadInt32(100052)).Value = ResourceReader.ReadDouble(100056)
+            dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100064)).Cells(ResourceReader.ReadInt32(100068)).Value = ResourceReader.ReadDouble(100072)
+            dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100080)).Cells(ResourceReader.ReadInt32(100084)).Value = ResourceReader.ReadDouble(100088)
+            dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100096)).Cells(ResourceReader.ReadInt32(100100)).Value = ResourceReader.ReadDouble(100104)
+            dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100112)).Cells(ResourceReader.ReadInt32(100116)).Value = ResourceReader.ReadDouble(100120)
+            dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100128)).Cells(ResourceReader.ReadInt32(100132)).Value = ResourceReader.ReadDouble(100136)
+            dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100144)).Cells(ResourceReader.ReadInt32(100148)).Value = ""
             ' Totals are recalculated only after every cell of the new line is set, so they
             ' include it.
             CalculateTotals()

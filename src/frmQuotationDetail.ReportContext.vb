@@ -10,6 +10,24 @@ Partial Friend NotInheritable Class ReportContext
                 Return Global.BelriRia.My.MyProject.Forms.frmQuotationDetail
             End Get
         End Property
+
+        ''' <summary>
+        ''' The quotation window under the other name that the quotation reports read it by.
+        ''' </summary>
+        Friend ReadOnly Property QuotationForm As Global.BelriRia.frmQuotationDetail
+            Get
+                Return QuotationDetail
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The dialog that the quotation window opens next (Instance), under the name it calls it by.
+        ''' </summary>
+        Friend ReadOnly Property QueryDialog As Form
+            Get
+                Return Instance
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

@@ -296,6 +296,8 @@ Partial Class frmQuotationDetail
         Me.dgvData.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvData.Name = "dgvData"
         Me.dgvData.TabIndex = 2
+        ' The item grid is also the grid that InitializeDetailGrid sets up.
+        Me.grid = Me.dgvData
         '
         'busyIndicator
         '

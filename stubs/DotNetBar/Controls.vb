@@ -83,6 +83,16 @@ Namespace DevComponents.DotNetBar.Controls
                 Style = If(value, ProgressBarStyle.Marquee, ProgressBarStyle.Blocks)
             End Set
         End Property
+
+        ''' <summary>IsRunning under the other name that callers set it by.</summary>
+        Public Property IsBusy As Boolean
+            Get
+                Return IsRunning
+            End Get
+            Set(value As Boolean)
+                IsRunning = value
+            End Set
+        End Property
     End Class
 
     Public Class DataGridViewX
