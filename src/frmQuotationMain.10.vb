@@ -7,7 +7,7 @@ Partial Public Class frmQuotationMain
     Private Sub ProcessQuotationLines(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim nQuotationId As Long
 
-        If QuotationGridView.RowCount = 0 Then
+        If gvOrderView.RowCount = 0 Then
             Exit Sub
         End If
 
@@ -15,7 +15,7 @@ Partial Public Class frmQuotationMain
         If AppFlags.IsQuietMode = True Then
             MessageBox.Show(StringTable2.GetString(31967), StringTable2.GetString(9311), MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
-            Dim nSelectedRows() As Integer = QuotationGridView.GetSelectedRows()
+            Dim nSelectedRows() As Integer = gvOrderView.GetSelectedRows()
             If nSelectedRows.Length > 0 Then
                 ' The default button is No, so pressing Enter keeps the quotations.
                 Dim nResponse As Byte = MessageBox.Show(StringTable2.GetString(34148), StringTable2.GetString(32208), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
@@ -23,7 +23,7 @@ Partial Public Class frmQuotationMain
             End If
 
             ' Holds grid repaints until EndUpdate while rows are being removed.
-            QuotationGridView.BeginUpdate()
+            gvOrderView.BeginUpdate()
             Dim nLP As Integer
             Dim nRowHandle As Integer
             Dim strSql As String
@@ -36,24 +36,24 @@ Partial Public Class frmQuotationMain
                 If (nRowHandle < 0) = False Then nQuotationId = CLng(QuotationGridView.GetRowCellValue(nRowHandle, StringTable2.GetString(205762)))
                 strSql = StringTable2.GetString(228037) & nQuotationId
                 ' The second statement runs only when the first one succeeds.
-                If _database.DoSQL(strSql) = True Then
+                If _database.ExecuteQuery(strSql) = True Then
                     strSql = StringTable2.GetString(219809) & nQuotationId
-                    Dim bDeleted As Boolean = _database.DoSQL(strSql)
+                    Dim bDeleted As Boolean = _database.ExecuteQuery(strSql)
                 End If
-                QuotationGridView.DeleteRow(nRowHandle)
+                gvOrderView.DeleteRow(nRowHandle)
                 lblRecordCount.Text = StringTable2.GetString(29531) & QuotationGridView.RowCount & StringTable2.GetString(29550)
                 ' Keeps the info label 5 pixels right of the count label, whose width changes with
                 ' its text. For example, Left 10 and Width 80 put it at 95.
-                lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 5
+                lblRecordInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 5
             Next nLP
 
-            QuotationGridView.EndUpdate()
+            gvOrderView.EndUpdate()
         End If
 
     End Sub
 
     Private Sub HandleGridClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        If TryCast(QuotationGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Exit Sub
+        If TryCast(gcOrder.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Exit Sub
         Dim gvView As DevExpress.XtraGrid.Views.Grid.GridView
         gvView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         Dim gHitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo
@@ -65,7 +65,7 @@ Partial Public Class frmQuotationMain
             _cachedTotal = CLng(QuotationGridView.GetRowCellValue(QuotationGridView.FocusedRowHandle, QuotationGridView.Columns(StringTable2.GetString(205762))).ToString)
             ' Only a positive value opens the detail.
             If IsNothing(_cachedTotal) Or (_cachedTotal > 0) = False Then Exit Sub
-            If TryCast(QuotationGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Exit Sub
+            If TryCast(gcOrder.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Exit Sub
 
             ' These flags are raised only while ShowQuotationDetail runs.
             DatabaseModule.IsDataLoaded = True

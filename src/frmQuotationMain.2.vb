@@ -13,27 +13,27 @@ Partial Public Class frmQuotationMain
     ''' Sets rate and total amount footers, replacing any group subtotals set before.
     ''' </summary>
     Private Sub BuildGroupSummaries()
-        SetUpGridData(QuotationGridView)
+        SetUpGridData(grdViewProduct)
         ' Clearing first stops repeated calls from stacking duplicate group subtotals.
-        QuotationGridView.GroupSummary.Clear()
-        QuotationGridView.OptionsView.ShowFooter = True
+        grdViewProduct.GroupSummary.Clear()
+        grdViewProduct.OptionsView.ShowFooter = True
         ' Collapsed groups show no footer; only expanded groups display their subtotals.
-        QuotationGridView.OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleIfExpanded
+        grdViewProduct.OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleIfExpanded
         Dim clsgrSmryItm As DevExpress.XtraGrid.GridGroupSummaryItem
         Dim Colprod As DevExpress.XtraGrid.Columns.GridColumn = Nothing
 
         ' The enum name must match an existing column, or the next line fails on Nothing.
-        Colprod = QuotationGridView.Columns.Item(eProduct.prneprRate.ToString())
+        Colprod = grdViewProduct.Columns.Item(eProduct.prneprRate.ToString())
         Colprod.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Average
         Colprod.SummaryItem.DisplayFormat = getValue(Constants.eAverage)
         ' The column footer averages the rate across all rows, while each group footer sums it
         ' within that group.
-        clsgrSmryItm = CType(QuotationGridView.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, eProduct.prneprRate.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
+        clsgrSmryItm = CType(grdViewProduct.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, eProduct.prneprRate.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
 
-        Colprod = QuotationGridView.Columns.Item(eProduct.prnefnTotalAmount.ToString())
+        Colprod = grdViewProduct.Columns.Item(eProduct.prnefnTotalAmount.ToString())
         Colprod.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Average
         Colprod.SummaryItem.DisplayFormat = getValue(Constants.eSale)
-        clsgrSmryItm = CType(QuotationGridView.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, eProduct.prnefnTotalAmount.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
+        clsgrSmryItm = CType(grdViewProduct.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, eProduct.prnefnTotalAmount.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
     End Sub
 
     ''' <summary>
@@ -41,27 +41,27 @@ Partial Public Class frmQuotationMain
     ''' group subtotals.
     ''' </summary>
     Public Sub GroupAllDataProduct()
-        SetUpGridData(QuotationGridView)
-        QuotationGridView.GroupSummary.Clear()
-        QuotationGridView.OptionsView.ShowFooter = True
-        QuotationGridView.OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleIfExpanded
+        SetUpGridData(grdViewProduct)
+        grdViewProduct.GroupSummary.Clear()
+        grdViewProduct.OptionsView.ShowFooter = True
+        grdViewProduct.OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleIfExpanded
         Dim clsgrSmryItm As DevExpress.XtraGrid.GridGroupSummaryItem
         Dim Colprod As DevExpress.XtraGrid.Columns.GridColumn = Nothing
 
-        Colprod = QuotationGridView.Columns.Item(eProduct.prneprTitle.ToString())
+        Colprod = grdViewProduct.Columns.Item(eProduct.prneprTitle.ToString())
         Colprod.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
         Colprod.SummaryItem.DisplayFormat = getValue(Constants.eProduct)
         ' Title is counted both in the column footer and per group.
-        clsgrSmryItm = CType(QuotationGridView.GroupSummary.Add(DevExpress.Data.SummaryItemType.Count, eProduct.prneprTitle.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
+        clsgrSmryItm = CType(grdViewProduct.GroupSummary.Add(DevExpress.Data.SummaryItemType.Count, eProduct.prneprTitle.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
 
-        Colprod = QuotationGridView.Columns.Item(eProduct.prneprGrandTotal.ToString())
+        Colprod = grdViewProduct.Columns.Item(eProduct.prneprGrandTotal.ToString())
         Colprod.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Average
         Colprod.SummaryItem.DisplayFormat = getValue(Constants.eAverage)
-        clsgrSmryItm = CType(QuotationGridView.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, eProduct.prneprGrandTotal.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
+        clsgrSmryItm = CType(grdViewProduct.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, eProduct.prneprGrandTotal.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
 
-        Colprod = QuotationGridView.Columns.Item(eProduct.prnefnTotalAmount.ToString())
+        Colprod = grdViewProduct.Columns.Item(eProduct.prnefnTotalAmount.ToString())
         Colprod.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Average
         Colprod.SummaryItem.DisplayFormat = getValue(Constants.eSale)
-        clsgrSmryItm = CType(QuotationGridView.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, eProduct.prnefnTotalAmount.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
+        clsgrSmryItm = CType(grdViewProduct.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, eProduct.prnefnTotalAmount.ToString()), DevExpress.XtraGrid.GridGroupSummaryItem)
     End Sub
 End Class

@@ -20,21 +20,21 @@ Partial Public Class frmQuotationMain
     Private Sub ConfigureGridColumns()
         ' Lets users pick rows by clicking the row indicator. Together with PrintSelectedRowsOnly
         ' below, the selected rows decide what gets printed.
-        QuotationGridView.OptionsSelection.UseIndicatorForSelection = True
-        QuotationGridView.OptionsSelection.MultiSelect = True
-        QuotationGridView.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect
-        QuotationGridView.OptionsBehavior.SmartVertScrollBar = True
+        GridView3.OptionsSelection.UseIndicatorForSelection = True
+        GridView3.OptionsSelection.MultiSelect = True
+        GridView3.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect
+        GridView3.OptionsBehavior.SmartVertScrollBar = True
         Dim col As GridColumn
         ' This unbound Boolean check column is the only column left editable, so users can tick
         ' rows while the total columns stay inert.
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Name = "colCheck"
         col.VisibleIndex = 0
         col.UnboundType = DevExpress.Data.UnboundColumnType.Boolean
         col.ColumnEdit = Me.RepositoryItemCheckEdit1
         col.OptionsColumn.AllowEdit = True
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.prodno)  '  "No Of Product(s)"
         col.FieldName = "No_Of_Products"
         col.VisibleIndex = 1
@@ -44,7 +44,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.AllowFocus = False
         col.Visible = SetupProgramValue("ShowNoOfProduct")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.lblGroupQty) ' ("Total Qty")
         col.FieldName = "G_Qty"
         col.VisibleIndex = 2
@@ -52,7 +52,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.AllowFocus = False
         col.Visible = SetupProgramValue("ShowField2")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.labelGroupPrice) ' "Total Price"
         col.FieldName = "G_Price"
         col.VisibleIndex = 3
@@ -60,7 +60,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.AllowFocus = False
         col.Visible = SetupProgramValue("ShowField3")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.labelGQP) '"Total Qty X Price"
         col.FieldName = "G_QxP"
         col.VisibleIndex = 4
@@ -70,7 +70,7 @@ Partial Public Class frmQuotationMain
 
         ' Each alignment column uses the shared RepoCmbAlingmt editor and is read-only. It is
         ' hidden from the customization form, so only its setting decides whether it shows.
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Name = "colATR_columnAlignment6"
         col.FieldName = "ATR_columnAlignment6"
         col.ColumnEdit = Me.RepoCmbAlingmt
@@ -81,7 +81,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.ReadOnly = True
         col.Visible = SetupProgramValue("ShowField5")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.labelDisTotQuantityPrice) '"Total System Discount"
         col.FieldName = "G_TDiscount"
         col.VisibleIndex = 6
@@ -89,7 +89,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.AllowFocus = False
         col.Visible = SetupProgramValue("ShowField6")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Name = "colATR_columnAlignment7"
         col.FieldName = "ATR_columnAlignment7"
         col.ColumnEdit = Me.RepoCmbAlingmt
@@ -100,7 +100,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.ReadOnly = True
         col.Visible = SetupProgramValue("ShowField7")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.labelQPQD) '"Total Qty x Price - Discount"
         col.FieldName = "G_QxP_D"
         col.VisibleIndex = 8
@@ -108,7 +108,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.AllowFocus = False
         col.Visible = SetupProgramValue("ShowField8")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Name = "colATR_columnAlignment8"
         col.FieldName = "ATR_columnAlignment8"
         col.ColumnEdit = Me.RepoCmbAlingmt
@@ -119,7 +119,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.ReadOnly = True
         col.Visible = SetupProgramValue("ShowField9")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.LBLTOTALHTCA) '"Total Before Vat"
         col.FieldName = "G_THVA"
         col.VisibleIndex = 10
@@ -130,7 +130,7 @@ Partial Public Class frmQuotationMain
         ' together.
         col.Visible = Not SetupProgramValue("IsBeforeVatVisible")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Name = "colATR_columnAlignment9"
         col.FieldName = "ATR_columnAlignment9"
         col.ColumnEdit = Me.RepoCmbAlingmt
@@ -141,7 +141,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.ReadOnly = True
         col.Visible = Not SetupProgramValue("IsBeforeVatVisible")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.labelLabelNetPrice)  ' "Total VAT"
         col.FieldName = "G_VAT"
         col.VisibleIndex = 12
@@ -149,7 +149,7 @@ Partial Public Class frmQuotationMain
         col.OptionsColumn.AllowFocus = False
         col.Visible = SetupProgramValue("ShowField12")
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Name = "colATR_columnAlignment10"
         col.FieldName = "ATR_columnAlignment10"
         col.ColumnEdit = Me.RepoCmbAlingmt
@@ -161,7 +161,7 @@ Partial Public Class frmQuotationMain
         col.Visible = SetupProgramValue("ShowField13")
 
 
-        col = QuotationGridView.Columns.Add()
+        col = GridView3.Columns.Add()
         col.Caption = _objTranslation.GetStringEx(App.DB.Translation, _objTranslation.GetStringEx(App.DB.Translation, ApplicationModule.PublicModules.labellabelTotatTTC))
         col.FieldName = "G_TTTC"
         col.UnboundType = DevExpress.Data.UnboundColumnType.Decimal
@@ -176,30 +176,30 @@ Partial Public Class frmQuotationMain
         FillComboWithBoolean(Me.CmbDiscountVisible)
         FillComboWithBoolean(Me.CmbCartonQtyVisible)
 
-        QuotationGridView.Columns("G_QxP_D").OptionsColumn.ReadOnly = True
+        GridView3.Columns("G_QxP_D").OptionsColumn.ReadOnly = True
         ' Only expands the groups that exist at this moment. Groups formed later keep the view's
         ' default state.
-        QuotationGridView.ExpandAllGroups()
+        GridView3.ExpandAllGroups()
         ' Quantity is an integer, so it has no decimals. The money totals use n2; for example,
         ' 1234.5 shows as 1,234.50 with the current culture's separators.
-        QuotationGridView.Columns("G_Qty").SummaryItem.DisplayFormat = "{0}"
-        QuotationGridView.Columns("G_Price").SummaryItem.DisplayFormat = "{0:n2} "
-        QuotationGridView.Columns("G_QxP").SummaryItem.DisplayFormat = "{0:n2}"
-        QuotationGridView.Columns("G_TDiscount").SummaryItem.DisplayFormat = "{0:n2}"
-        QuotationGridView.Columns("G_QxP_D").SummaryItem.DisplayFormat = "{0:n2}"
-        QuotationGridView.Columns("G_THT").SummaryItem.DisplayFormat = "{0:n2}"
+        GridView3.Columns("G_Qty").SummaryItem.DisplayFormat = "{0}"
+        GridView3.Columns("G_Price").SummaryItem.DisplayFormat = "{0:n2} "
+        GridView3.Columns("G_QxP").SummaryItem.DisplayFormat = "{0:n2}"
+        GridView3.Columns("G_TDiscount").SummaryItem.DisplayFormat = "{0:n2}"
+        GridView3.Columns("G_QxP_D").SummaryItem.DisplayFormat = "{0:n2}"
+        GridView3.Columns("G_THT").SummaryItem.DisplayFormat = "{0:n2}"
 
-        QuotationGridView.Columns("G_VAT").SummaryItem.DisplayFormat = "{0:n2}"
-        QuotationGridView.Columns("G_TTTC").SummaryItem.DisplayFormat = "{0:n2}"
+        GridView3.Columns("G_VAT").SummaryItem.DisplayFormat = "{0:n2}"
+        GridView3.Columns("G_TTTC").SummaryItem.DisplayFormat = "{0:n2}"
         ' Relies on at least two group summary items already existing, because a missing index
         ' throws. SummaryType None blanks those two items without removing them.
-        QuotationGridView.GroupSummary.Items(0).SummaryType = DevExpress.Data.SummaryItemType.None
-        QuotationGridView.GroupSummary.Items(1).SummaryType = DevExpress.Data.SummaryItemType.None
+        GridView3.GroupSummary.Items(0).SummaryType = DevExpress.Data.SummaryItemType.None
+        GridView3.GroupSummary.Items(1).SummaryType = DevExpress.Data.SummaryItemType.None
         ' Fixed group row height in pixels.
-        QuotationGridView.GroupRowHeight = 48
+        GridView3.GroupRowHeight = 48
 
-        QuotationGridView.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.None
-        QuotationGridView.OptionsPrint.PrintSelectedRowsOnly = True
+        GridView3.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.None
+        GridView3.OptionsPrint.PrintSelectedRowsOnly = True
     End Sub
 
 End Class

@@ -7,47 +7,47 @@ Partial Public Class frmQuotationMain
 
         ' Each switch is stored as an Int32 and any nonzero value counts as true; the same
         ' rule holds for every "<> 0" read below.
-        Me.QuotationGridView.OptionsSelection.MultiSelect = ResourceReader.ReadInt32(105936) <> 0
+        Me.GridViewQuotationLines.OptionsSelection.MultiSelect = ResourceReader.ReadInt32(105936) <> 0
         ' CType turns the stored number into the enum without checking its range, so a value
         ' outside the enum is not rejected here.
-        Me.QuotationGridView.OptionsSelection.MultiSelectMode = CType(ResourceReader.ReadInt32(105940), DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode)
-        Me.QuotationGridView.OptionsSelection.ShowCheckBoxSelectorInColumnHeader = CType(ResourceReader.ReadInt32(105944), DevExpress.Utils.DefaultBoolean)
+        Me.GridViewQuotationLines.OptionsSelection.MultiSelectMode = CType(ResourceReader.ReadInt32(105940), DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode)
+        Me.GridViewQuotationLines.OptionsSelection.ShowCheckBoxSelectorInColumnHeader = CType(ResourceReader.ReadInt32(105944), DevExpress.Utils.DefaultBoolean)
 
         Dim col As DevExpress.XtraGrid.Columns.GridColumn = New DevExpress.XtraGrid.Columns.GridColumn
         ' The columns are cleared before they are added, so calling this again rebuilds the
         ' set rather than adding a second copy of every column.
-        Me.QuotationGridView.Columns.Clear()
+        Me.GridViewQuotationLines.Columns.Clear()
 
         ' AddField binds the column by field name, so this text must match a field in the
         ' grid's data.
-        col = Me.QuotationGridView.Columns.AddField(StringTable2.GetString(205762))
+        col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(205762))
         col.Caption = StringTable2.GetString(205762)
         col.UnboundType = CType(ResourceReader.ReadInt32(105948), DevExpress.Data.UnboundColumnType)
-        Dim firstIndex As Integer = Me.QuotationGridView.Columns.IndexOf(col)
+        Dim firstIndex As Integer = Me.GridViewQuotationLines.Columns.IndexOf(col)
         ' Visible is set last in each block. When columns are made visible one after another,
         ' each one is placed after those already shown, so reordering these blocks changes the
         ' on-screen column order.
         col.Visible = ResourceReader.ReadInt32(105952) <> 0
 
-        col = Me.QuotationGridView.Columns.AddField(StringTable2.GetString(121696))
+        col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(121696))
         col.Name = StringTable2.GetString(121696)
         col.Caption = StringTable2.GetString(27379)
         col.UnboundType = CType(ResourceReader.ReadInt32(105956), DevExpress.Data.UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(105960) <> 0
 
-        col = Me.QuotationGridView.Columns.AddField(StringTable2.GetString(27406))
+        col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(27406))
         col.Name = StringTable2.GetString(27406)
         col.Caption = StringTable2.GetString(27431)
         col.UnboundType = CType(ResourceReader.ReadInt32(105964), DevExpress.Data.UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(105968) <> 0
 
-        col = Me.QuotationGridView.Columns.AddField(StringTable2.GetString(9004))
+        col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(9004))
         col.Caption = StringTable2.GetString(9004)
         col.Caption = StringTable2.GetString(9357)
         col.UnboundType = CType(ResourceReader.ReadInt32(105972), DevExpress.Data.UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(105976) <> 0
 
-        col = Me.QuotationGridView.Columns.AddField(StringTable2.GetString(9027))
+        col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(9027))
         Dim gv As DevExpress.XtraGrid.Views.Grid.GridView
         With col
             .Caption = StringTable2.GetString(27638)
@@ -58,11 +58,11 @@ Partial Public Class frmQuotationMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(105988), DevExpress.Utils.HorzAlignment)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(105992), DevExpress.Utils.HorzAlignment)
-            Dim fifthIndex As Integer = Me.QuotationGridView.Columns.IndexOf(col)
+            Dim fifthIndex As Integer = Me.GridViewQuotationLines.Columns.IndexOf(col)
             col.Visible = ResourceReader.ReadInt32(105996) <> 0
         End With
 
-        col = Me.QuotationGridView.Columns.AddField(StringTable2.GetString(18436))
+        col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(18436))
         With col
             .Caption = StringTable2.GetString(18567)
             .UnboundType = CType(ResourceReader.ReadInt32(106000), DevExpress.Data.UnboundColumnType)
@@ -70,11 +70,11 @@ Partial Public Class frmQuotationMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(106008), DevExpress.Utils.HorzAlignment)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(106012), DevExpress.Utils.HorzAlignment)
-            Dim sixthIndex As Integer = Me.QuotationGridView.Columns.IndexOf(col)
+            Dim sixthIndex As Integer = Me.GridViewQuotationLines.Columns.IndexOf(col)
             col.Visible = ResourceReader.ReadInt32(106016) <> 0
         End With
 
-        col = Me.QuotationGridView.Columns.AddField(StringTable2.GetString(27700))
+        col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(27700))
         With col
             .Caption = StringTable2.GetString(13209)
             .UnboundType = CType(ResourceReader.ReadInt32(106020), DevExpress.Data.UnboundColumnType)
@@ -85,7 +85,7 @@ Partial Public Class frmQuotationMain
             col.Visible = ResourceReader.ReadInt32(106036) <> 0
         End With
 
-        col = Me.QuotationGridView.Columns.AddField(StringTable2.GetString(121719))
+        col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(121719))
         col.Caption = StringTable2.GetString(12823)
         col.UnboundType = CType(ResourceReader.ReadInt32(106040), DevExpress.Data.UnboundColumnType)
         col.AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(106044), DevExpress.Utils.HorzAlignment)
@@ -94,7 +94,7 @@ Partial Public Class frmQuotationMain
 
         ' DirectCast throws if MainView is not a GridView, so this fails at run time if the
         ' main view is replaced with another kind of view.
-        gv = DirectCast(Me.QuotationGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        gv = DirectCast(Me.GridControlQuotationLines.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
         With gv
             .OptionsBehavior.Editable = ResourceReader.ReadInt32(106056) <> 0
             .OptionsView.ShowGroupPanel = ResourceReader.ReadInt32(106060) <> 0
@@ -102,7 +102,7 @@ Partial Public Class frmQuotationMain
             .OptionsCustomization.AllowGroup = ResourceReader.ReadInt32(106068) <> 0
         End With
 
-        With Me.QuotationGridView
+        With Me.GridViewQuotationLines
             ' Every font in this block uses the same family name, so the header, rows, footer
             ' and groups change typeface together.
             .Appearance.HeaderPanel.Font = New Font(StringTable2.GetString(538), ResourceReader.ReadSingle(106072), CType(ResourceReader.ReadInt32(106076), FontStyle))

@@ -66,11 +66,11 @@ Partial Public Class frmQuotationMain
         ' it, e.g. "Records: (125)".
         btnShowAll.Left = lblRecordCount.Left + lblRecordCount.Width + 6
 
-        QuotationGridView.OptionsBehavior.Editable = False
+        gvQuotations.OptionsBehavior.Editable = False
         ' No row is selected right after a reload.
-        itemEdit.Enabled = False
-        itemEdit.Enabled = False
-        itemDelete.Enabled = False
+        btnEdit.Enabled = False
+        btnEdit.Enabled = False
+        btnDelete.Enabled = False
 
         Return _quotationTable
     End Function
@@ -108,7 +108,7 @@ Partial Public Class frmQuotationMain
             DatabaseModule.SqlText = "Select Count(ID) From QOTHD"
             ' Blocks only when more than 10 exist; with exactly 10, an 11th can still be
             ' started.
-            If _database.CheckDuplicateID(DatabaseModule.SqlText) > 10 Then
+            If _database.Exec_Count(DatabaseModule.SqlText) > 10 Then
                 MessageBox.Show("The number of quotations allowed in this edition has been reached.", "Quotation", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return
             End If

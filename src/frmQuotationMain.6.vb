@@ -19,12 +19,12 @@ Partial Public Class frmQuotationMain
             ' The same item-wise or quotation-wise branch appears in OnQuantityKeyPress, so a
             ' change to one should be made in both. Columns and summaries are configured only
             ' after the new table is bound, so they apply to that table.
-            If If(BoolConverter.Invoke(chkSearchProduct), 1, 0) = ConstantTable.ReadInt32(106564) Then
-                GridBinder.Invoke(QuotationGrid, BuildItemTable(ConstantTable.ReadInt32(106568) <> 0, ConstantTable.ReadInt32(106572)))
+            If If(BoolConverter.Invoke(itemWiseCheck), 1, 0) = ConstantTable.ReadInt32(106564) Then
+                GridBinder.Invoke(resultGrid, BuildItemTable(ConstantTable.ReadInt32(106568) <> 0, ConstantTable.ReadInt32(106572)))
                 ConfigureGridColumns()
                 BuildGroupSummaries()
             Else
-                GridBinder.Invoke(QuotationGrid, BuildQuotationTable(ConstantTable.ReadInt32(106576) <> 0, ConstantTable.ReadInt32(106580)))
+                GridBinder.Invoke(resultGrid, BuildQuotationTable(ConstantTable.ReadInt32(106576) <> 0, ConstantTable.ReadInt32(106580)))
                 ConfigureGridView()
                 Holder122.Invoke(Me)
             End If
@@ -36,11 +36,11 @@ Partial Public Class frmQuotationMain
     End Sub
 
     Private Sub OnLoadQuotation(sender As Object, e As EventArgs) Handles QuotationGridView.DoubleClick
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(QuotationGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(resultGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
         Try
             ' The value read from resultGridView is kept in _cachedTotal, and the checks that
             ' follow decide whether the detail opens.
-            _cachedTotal = Holder23.InvokeShared(SelfHolder134.Invoke(CriteriaBuilder.Invoke(QuotationGridView, ProtectedSelfHolder041.Invoke(QuotationGridView), CypressHolder.Invoke(UnitHolder.Invoke(QuotationGridView), StringTable2.GetString(205762)))))
+            _cachedTotal = Holder23.InvokeShared(SelfHolder134.Invoke(CriteriaBuilder.Invoke(resultGridView, ProtectedSelfHolder041.Invoke(resultGridView), CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(205762)))))
             ' Or evaluates both sides, so the comparison runs even when the first check already
             ' passes.
             If Holder011.InvokeShared(_cachedTotal) Or If(_cachedTotal > ConstantTable.ReadInt32(106596), 1, 0) = ConstantTable.ReadInt32(106600) Then
@@ -48,7 +48,7 @@ Partial Public Class frmQuotationMain
             End If
             ' The view check from the top of the handler is made again after the value has been
             ' read.
-            If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(QuotationGrid))) = ConstantTable.ReadInt32(106604) Then
+            If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(resultGrid))) = ConstantTable.ReadInt32(106604) Then
                 Exit Sub
             End If
             ' If ShowQuotationDetail throws, the empty Catch skips the resets below, and these
@@ -65,19 +65,19 @@ Partial Public Class frmQuotationMain
     End Sub
 
     Private Sub OnQuantityKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
-        If SlotHolder106.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(txtSearch)), "", ConstantTable.ReadInt32(106632) <> 0) = ConstantTable.ReadInt32(106636) Or EmptyStringCheck.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(txtSearch))) = ConstantTable.ReadInt32(106640) Then Exit Sub
+        If SlotHolder106.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit)), "", ConstantTable.ReadInt32(106632) <> 0) = ConstantTable.ReadInt32(106636) Or EmptyStringCheck.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit))) = ConstantTable.ReadInt32(106640) Then Exit Sub
         If InstanceHolder023.Invoke(e) = ConstantTable.ReadInt32(106644) Then
             LoginValidator.Invoke(e, ConstantTable.ReadInt32(106648) <> 0)
             ' The search text goes through three substitutions with an empty string before the
             ' list is rebuilt from it.
-            SlotHolder075.Invoke(txtSearch, PolicyHolder.Invoke(PolicyHolder.Invoke(FiscalYearHolder.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(txtSearch)), StringTable2.GetString(232), "", ConstantTable.ReadInt32(106652), ConstantTable.ReadInt32(106656), CType(ConstantTable.ReadInt32(106660), CompareMethod)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
+            SlotHolder075.Invoke(searchTextEdit, PolicyHolder.Invoke(PolicyHolder.Invoke(FiscalYearHolder.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit)), StringTable2.GetString(232), "", ConstantTable.ReadInt32(106652), ConstantTable.ReadInt32(106656), CType(ConstantTable.ReadInt32(106660), CompareMethod)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
             Try
-                If If(BoolConverter.Invoke(chkSearchProduct), 1, 0) = ConstantTable.ReadInt32(106664) Then
-                    GridBinder.Invoke(QuotationGrid, BuildItemTable(ConstantTable.ReadInt32(106668) <> 0, ConstantTable.ReadInt32(106672)))
+                If If(BoolConverter.Invoke(itemWiseCheck), 1, 0) = ConstantTable.ReadInt32(106664) Then
+                    GridBinder.Invoke(resultGrid, BuildItemTable(ConstantTable.ReadInt32(106668) <> 0, ConstantTable.ReadInt32(106672)))
                     ConfigureGridColumns()
                     BuildGroupSummaries()
                 Else
-                    GridBinder.Invoke(QuotationGrid, BuildQuotationTable(ConstantTable.ReadInt32(106676) <> 0, ConstantTable.ReadInt32(106680)))
+                    GridBinder.Invoke(resultGrid, BuildQuotationTable(ConstantTable.ReadInt32(106676) <> 0, ConstantTable.ReadInt32(106680)))
                     ConfigureGridView()
                     Holder122.Invoke(Me)
                 End If
@@ -95,15 +95,15 @@ Partial Public Class frmQuotationMain
     End Sub
 
     Private Sub OnRefreshGrid(sender As Object, e As EventArgs)
-        GridRefresher.Invoke(QuotationGridView)
-        CostCenters.Invoke(QuantityRounder.Invoke(QuotationGridView))
+        GridRefresher.Invoke(resultGridView)
+        CostCenters.Invoke(QuantityRounder.Invoke(resultGridView))
         ' This handler always binds the item table, whatever the state of itemWiseCheck.
-        GridBinder.Invoke(QuotationGrid, BuildItemTable(ConstantTable.ReadInt32(106700) <> 0, ConstantTable.ReadInt32(106704)))
+        GridBinder.Invoke(resultGrid, BuildItemTable(ConstantTable.ReadInt32(106700) <> 0, ConstantTable.ReadInt32(106704)))
         ConfigureGridColumns()
         BuildGroupSummaries()
         ExtraCharges.Invoke(firstOptionItem, ConstantTable.ReadInt32(106708) <> 0)
         ExtraCharges.Invoke(secondOptionItem, ConstantTable.ReadInt32(106712) <> 0)
-        ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(QuotationGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106716) <> 0)
+        ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106716) <> 0)
     End Sub
 
     Private Sub OnConfigureGroupSummary(sender As Object, e As EventArgs)
@@ -114,33 +114,33 @@ Partial Public Class frmQuotationMain
         ConfigureGridColumns()
         ' This uses the one-argument BuildQuotationTable, unlike the two-argument calls elsewhere.
         ' Here columns are configured before binding, the reverse of the other handlers.
-        GridBinder.Invoke(QuotationGrid, BuildQuotationTable(CByte(ConstantTable.ReadInt32(106724))))
+        GridBinder.Invoke(resultGrid, BuildQuotationTable(CByte(ConstantTable.ReadInt32(106724))))
         ' Leaving here keeps the new table bound, but with no group summaries built.
-        If PanelRegistry.Invoke(QuotationGridView) = ConstantTable.ReadInt32(106728) Then
+        If PanelRegistry.Invoke(resultGridView) = ConstantTable.ReadInt32(106728) Then
             Exit Sub
         End If
         BuildGroupSummaries()
-        GridRefresher.Invoke(QuotationGridView)
-        CostCenters.Invoke(QuantityRounder.Invoke(QuotationGridView))
+        GridRefresher.Invoke(resultGridView)
+        CostCenters.Invoke(QuantityRounder.Invoke(resultGridView))
         ExtraCharges.Invoke(firstOptionItem, ConstantTable.ReadInt32(106732) <> 0)
         ExtraCharges.Invoke(secondOptionItem, ConstantTable.ReadInt32(106736) <> 0)
         ' This is the same column name that the first summary item uses.
-        SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(QuotationGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106740))
-        ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(QuotationGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106744) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(QuotationGridView), CType(ConstantTable.ReadInt32(106748), GroupFooterShowMode))
+        SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106740))
+        ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106744) <> 0)
+        Holder055.Invoke(ProtectedSelfHolder123.Invoke(resultGridView), CType(ConstantTable.ReadInt32(106748), GroupFooterShowMode))
         summaryItem = Holder120.InvokeShared()
         Holder084.Invoke(summaryItem, StringTable2.GetString(121719))
         SummaryTypeSetter.Invoke(summaryItem, CType(ConstantTable.ReadInt32(106752), SummaryItemType))
         ScheduleHolder.Invoke(summaryItem, StringTable2.GetString(31885))
-        Dim firstIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(QuotationGridView), summaryItem)
+        Dim firstIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(resultGridView), summaryItem)
         footerItem = Holder120.InvokeShared()
         Holder084.Invoke(footerItem, StringTable2.GetString(27584))
         SummaryTypeSetter.Invoke(footerItem, CType(ConstantTable.ReadInt32(106756), SummaryItemType))
         ScheduleHolder.Invoke(footerItem, StringTable2.GetString(31930))
         ' The second item is linked to the column looked up by the same name its field was given
         ' above.
-        QuarryHolder.Invoke(footerItem, CypressHolder.Invoke(UnitHolder.Invoke(QuotationGridView), StringTable2.GetString(27584)))
-        Dim secondIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(QuotationGridView), footerItem)
+        QuarryHolder.Invoke(footerItem, CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(27584)))
+        Dim secondIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(resultGridView), footerItem)
     End Sub
 
 End Class

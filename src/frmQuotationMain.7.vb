@@ -7,7 +7,7 @@ Partial Public Class frmQuotationMain
 
     Private Sub LoadQuotationData(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim rowCounter, recordCount As Long
-        DatabaseModule.SqlText = "" & CStr(RecordStore.Defaults.Setting) & "" & FormatMyDate(dtpDateBegin.Value) & "" & FormatMyDate(dtpDateEnd.Value) & ""
+        DatabaseModule.SqlText = "" & CStr(RecordStore.Defaults.Setting) & "" & FormatMyDate(dtpFrom.Value) & "" & FormatMyDate(dtpTo.Value) & ""
         _quotationTable = New DataTable()
         Dim idColumn As DataColumn = _quotationTable.Columns.Add("", GetType(Integer))
         Dim numberColumn As DataColumn = _quotationTable.Columns.Add("", GetType(Integer))
@@ -29,23 +29,23 @@ Partial Public Class frmQuotationMain
             End If
             rowCounter = rowCounter + 1
         End While
-        QuotationGrid.DataSource = _quotationTable
+        gridQuotations.DataSource = _quotationTable
         BuildGroupSummaries()
         recordCount = _quotationTable.Rows.Count
         If recordCount <> 0 Then
-            lblRecordCount.Text = "" & Format(recordCount, "") & ""
+            lblCount.Text = "" & Format(recordCount, "") & ""
         Else
-            lblRecordCount.Text = ""
+            lblCount.Text = ""
         End If
         ' Placed after the count text changes so the status label sits 6 pixels past the label's
         ' new width.
-        lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 6
+        lblStatus.Left = lblCount.Left + lblCount.Width + 6
         txtSearch.Text = ""
         txtSearch.Focus()
         ' The reloaded grid has no selected row, so editing stays off until one is picked.
-        QuotationGridView.OptionsBehavior.Editable = False
-        itemEdit.Enabled = False
-        itemDelete.Enabled = False
+        gridViewQuotations.OptionsBehavior.Editable = False
+        btnEdit.Enabled = False
+        btnDelete.Enabled = False
     End Sub
 
     Public Function FormatMyDate(ByVal MyDate As Date) As String

@@ -35,9 +35,9 @@ Partial Public Class frmQuotationMain
                     If answer = Support.ConstantTable.ReadInt32(106992) Then
                         sql = Support.StringTable2.GetString(228037) & CStr(quotationNo)
                         ' The second statement runs only when the first RunSQL returns True.
-                        If _database.DoSQL(sql) Then
+                        If _database.RunSQL(sql) Then
                             sql = Support.StringTable2.GetString(219809) & CStr(quotationNo)
-                            _database.DoSQL(sql)
+                            _database.RunSQL(sql)
                             Support.ReportContext.ActiveDocument.MessageForm.ShowDialog()
                         End If
                         ' This runs whether or not the first statement succeeded, so the grid

@@ -17,7 +17,7 @@ Partial Public Class frmQuotationMain
         ' Only this Result value narrows the query to the period between DatabaseModule.StartTime
         ' and EndTime.
         If Result = ResourceReader.ReadInt32(107068) Then
-            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(228130) & Me.FormatMyDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & Me.FormatMyDate(DatabaseModule.EndTime) & StringTable2.GetString(228288)
+            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(228130) & Me.FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & Me.FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(228288)
         End If
 
         _quotationTable = New DataTable()
@@ -50,21 +50,21 @@ Partial Public Class frmQuotationMain
 
         Me.txtSearch.Text = ""
         Me.txtSearch.Focus()
-        Me.lblRecordCount.Text = StringTable2.GetString(29531) & RowCount & StringTable2.GetString(29550)
+        Me.lblCount.Text = StringTable2.GetString(29531) & RowCount & StringTable2.GetString(29550)
         ' Keeps lblInfo right after the count text, whose width varies with the number.
-        Me.lblInfo.Left = Me.lblRecordCount.Left + Me.lblRecordCount.Width + ResourceReader.ReadInt32(107148)
+        Me.lblInfo.Left = Me.lblCount.Left + Me.lblCount.Width + ResourceReader.ReadInt32(107148)
 
-        View = Me.QuotationGridView
+        View = Me.gvQuotations
         View.OptionsBehavior.Editable = ResourceReader.ReadInt32(107152) <> 0
-        Me.itemEdit.Enabled = ResourceReader.ReadInt32(107156) <> 0
-        Me.itemDelete.Enabled = ResourceReader.ReadInt32(107160) <> 0
+        Me.btnEdit.Enabled = ResourceReader.ReadInt32(107156) <> 0
+        Me.btnDelete.Enabled = ResourceReader.ReadInt32(107160) <> 0
         Return _quotationTable
     End Function
 
     Private Sub HandleSaveRequest(sender As Object, e As EventArgs) Handles ButtonItem3.Click
         Dim QuotationID As Long
-        If Not (TryCast(Me.QuotationGrid.MainView, GridView).RowCount = ResourceReader.ReadInt32(107164)) Then
-            QuotationID = CLng(Me.QuotationGridView.GetRowCellValue(Me.QuotationGridView.FocusedRowHandle, Me.QuotationGridView.Columns(StringTable2.GetString(205762))))
+        If Not (TryCast(Me.gcQuotations.MainView, GridView).RowCount = ResourceReader.ReadInt32(107164)) Then
+            QuotationID = CLng(Me.gvQuotations.GetRowCellValue(Me.gvQuotations.FocusedRowHandle, Me.gvQuotations.Columns(StringTable2.GetString(205762))))
             If IsNothing(QuotationID) Or (If(QuotationID > ResourceReader.ReadInt32(107168), 1, 0) = ResourceReader.ReadInt32(107172)) Then
                 Return
             End If
@@ -72,7 +72,7 @@ Partial Public Class frmQuotationMain
             ' a message instead.
             If AppFlags.IsQuietMode Then
                 DatabaseModule.SqlText = StringTable2.GetString(226136)
-                If _database.CheckDuplicateID(DatabaseModule.SqlText) > ResourceReader.ReadInt32(107176) Then
+                If _database.GetRecordCount(DatabaseModule.SqlText) > ResourceReader.ReadInt32(107176) Then
                     MessageBox.Show(StringTable2.GetString(73233), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(107180), MessageBoxButtons), CType(ResourceReader.ReadInt32(107184), MessageBoxIcon))
                     Return
                 End If

@@ -1,3 +1,5 @@
+Imports A = Support
+
 Partial Public Class frmQuotationMain
     Dim _cachedTotal As Long
     Private _isFeatureEnabled As Boolean
@@ -6,7 +8,7 @@ Partial Public Class frmQuotationMain
     Private _dataGrid As clsDataGrid
     Private _quotationTable As DataTable
     Public Sub New()
-        _isFeatureEnabled = (Support.ConstantTable.ReadInt32(107324) <> 0)
+        _isFeatureEnabled = (A.ConstantTable.ReadInt32(107324) <> 0)
         ' Helpers are created before InitializeComponent, so they already exist while designer
         ' setup runs.
         _comboBoxData = New clsComboBoxData
