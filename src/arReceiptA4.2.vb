@@ -72,7 +72,7 @@ Partial Public Class arReceiptA4
         ' The limit comes from the active document's NoOfLinesGrid setting through
         ' KestrelHolder.GetLimit. The test is strict, so a count equal to the limit still takes
         ' the Else branch.
-        If _intState > KestrelHolder.GetLimit(ReportContext.ActiveDocument.Settings.NoOfLinesGrid) Then
+        If _intState > KestrelHolder.GetLimit(ReportContext.ActiveDocument.sysDoc.NoOfLinesGrid) Then
             ' Both branches pass the same fetch arguments. Only the flag differs, and it is true
             ' when the value read is nonzero.
             InstanceHolder015.SetVisible(eArgs, ResourceReader.ReadInt32(181680) <> 0)

@@ -12,7 +12,7 @@ Partial Public Class arReceiptA4
             .Orientation = CType(ResourceReader.ReadInt32(181720), DataDynamics.ActiveReports.Document.PageOrientation)
             ' Only case 2 also sets a custom width and height. A paper type outside 0 to 2 leaves
             ' PaperKind as it was.
-            Select Case CInt(ReportContext.ActiveDocument.InvoiceDetail._paperSizeComboBox.SelectedIndex)
+            Select Case CInt(My.Forms.frmInvoiceDetail.PaperType)
                 Case 0
                     .PaperKind = CType(ResourceReader.ReadInt32(181724), PaperKind)
                 Case 1
@@ -58,46 +58,46 @@ Partial Public Class arReceiptA4
         txtDetail01.Text = ""
         txtUnit.Text = ""
         txtDetail02.Text = ""
-        lblReceiptTitle.Text = UCase(CStr(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox.Text))
+        lblReceiptTitle.Text = UCase(CStr(My.Forms.frmInvoiceDetail.ReceiptTitle))
     End Sub
 
     Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
         txtRowNumber.Text = _intState & StringTable2.GetString(3425)
         With ReportContext.ActiveDocument.InvoiceDetail
-            If CBool(._showIdCheckBox.Checked) Then
-                txtDescription.Text = Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181744)).Value)) & StringTable2.GetString(69588) & Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181748)).Value))
+            If CBool(.ShowProductCode) Then
+                txtDescription.Text = Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181744)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181748)).Value))
             Else
-                txtDescription.Text = Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181752)).Value))
+                txtDescription.Text = Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181752)).Value))
             End If
-            ' The note is appended only when this cell is non-blank and chkAppendNote is set.
-            If Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181756)).Value)) <> "" Then
-                If CBool(.chkAppendNote.Checked) Then
-                    txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181772)).Value))
+            ' The note is appended only when this cell is non-blank and ShowNote is set.
+            If Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181756)).Value)) <> "" Then
+                If CBool(.ShowNote) Then
+                    txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181772)).Value))
                 End If
             End If
-            txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181776)).Value), StringTable2.GetString(9062))
-            txtUnit.Text = Trim(CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181780)).Value))
+            txtQuantity.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181776)).Value), StringTable2.GetString(9062))
+            txtUnit.Text = Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181780)).Value))
         End With
-        If CBool(ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked) Then
+        If CBool(My.Forms.frmInvoiceDetail.ShowPrice) Then
             With ReportContext.ActiveDocument.InvoiceDetail
-                txtUnitPrice.Text = Format(CDbl(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181784)).Value), StringTable2.GetString(9062))
-                If CBool(ReportContext.ActiveDocument.InvoiceDetail.rbTaxPercent.Checked) Then
-                    txtTaxRate.Text = Format(CDbl(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181788)).Value), StringTable2.GetString(9062))
+                txtUnitPrice.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181784)).Value), StringTable2.GetString(9062))
+                If CBool(My.Forms.frmInvoiceDetail.IsNumericTax) Then
+                    txtTaxRate.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181788)).Value), StringTable2.GetString(9062))
                 Else
                     ' The raw cell text is used here without CDbl, so a non-numeric tax value does
                     ' not throw.
-                    txtTaxRate.Text = CStr(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181792)).Value & StringTable2.GetString(10647))
+                    txtTaxRate.Text = CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181792)).Value & StringTable2.GetString(10647))
                 End If
-                txtAmount.Text = Format(CDbl(._dataGridView.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181796)).Value), StringTable2.GetString(9062))
+                txtAmount.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181796)).Value), StringTable2.GetString(9062))
             End With
             ' This adds the displayed text, not the cell, so the total matches the rounding of the
             ' format string. Lines printed without prices are never added.
             _doubleState += CDbl(txtAmount.Text)
         Else
             With ReportContext.ActiveDocument.InvoiceDetail
-                txtUnitPrice.Text = CStr(.txtEmptyValue.Text)
-                txtTaxRate.Text = CStr(.txtEmptyValue.Text)
-                txtAmount.Text = CStr(.txtEmptyValue.Text)
+                txtUnitPrice.Text = CStr(.BlankText)
+                txtTaxRate.Text = CStr(.BlankText)
+                txtAmount.Text = CStr(.BlankText)
             End With
         End If
         ' This must stay the last step, because every read above uses the current _intCounter row.

@@ -9,7 +9,7 @@ Partial Public Class arReceiptA4
 
     ''' <summary>
     ''' Handles a report event and fills the header from the open invoice screen through
-    ''' ReportContext.ActiveDocument.InvoiceDetail. That object is read without a null check, so an
+    ''' ReportContext.ActiveDocument.Invoice. That object is read without a null check, so an
     ''' invoice must be open before the report runs. Fields a branch skips keep whatever text or
     ''' visibility they already had.
     ''' </summary>
@@ -21,13 +21,13 @@ Partial Public Class arReceiptA4
         ' The receipt type is compared against four configured values, and the first match wins.
         ' The employee-name branch runs only when none of them match. If nothing matches and
         ' chkShowEmployee is off, txtEmpName and txtAmountL keep their current text.
-        If ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) = ResourceReader.ReadInt32(181972) Then
+        If ReceiptHolder.Invoke(ReportContext.ActiveDocument.Invoice.cboReceiptType) = ResourceReader.ReadInt32(181972) Then
             TextSetter.Invoke(Me.txtEmpName, StringTable2.GetString(61895))
             TextSetter.Invoke(Me.txtAmountL, StringTable2.GetString(324327))
-        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) = ResourceReader.ReadInt32(181976) Then
+        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.Invoice.cboReceiptType) = ResourceReader.ReadInt32(181976) Then
             TextSetter.Invoke(Me.txtEmpName, StringTable2.GetString(61924))
             TextSetter.Invoke(Me.txtAmountL, StringTable2.GetString(324342))
-        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) = ResourceReader.ReadInt32(181980) Then
+        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.Invoice.cboReceiptType) = ResourceReader.ReadInt32(181980) Then
             TextSetter.Invoke(Me.txtEmpName, StringTable2.GetString(61947))
             ' This is the only receipt type that also changes fonts. Both labels get the same font
             ' name, but each label reads its own size and style entry. The other types leave the
@@ -35,32 +35,32 @@ Partial Public Class arReceiptA4
             Holder0452.Invoke(Me.txtEmpName, FontFactory.Apply(StringTable2.GetString(295511), ResourceReader.ReadSingle(181984), CType(ResourceReader.ReadInt32(181988), FontStyle)))
             TextSetter.Invoke(Me.txtAmountL, StringTable2.GetString(324365))
             Holder0452.Invoke(Me.txtAmountL, FontFactory.Apply(StringTable2.GetString(295511), ResourceReader.ReadSingle(181992), CType(ResourceReader.ReadInt32(181996), FontStyle)))
-        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) = ResourceReader.ReadInt32(182000) Then
+        ElseIf ReceiptHolder.Invoke(ReportContext.ActiveDocument.Invoice.cboReceiptType) = ResourceReader.ReadInt32(182000) Then
             TextSetter.Invoke(Me.txtEmpName, StringTable2.GetString(62108))
             TextSetter.Invoke(Me.txtAmountL, StringTable2.GetString(324404))
-        ElseIf BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowEmployee) Then
+        ElseIf BoolConverter.Invoke(ReportContext.ActiveDocument.Invoice.chkShowEmployee) Then
             ' txtAmountL is blanked here, so the amount label does not show next to the employee
             ' name.
             TextSetter.Invoke(Me.txtAmountL, "")
-            TextSetter.Invoke(Me.txtEmpName, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._employeeNameTextBox)))
+            TextSetter.Invoke(Me.txtEmpName, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtEmployeeName)))
         End If
 
         ' lblCheckNumber's visibility changes only when this check holds. Nothing here sets it
         ' back on the other path.
-        If SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._bankRefTextBox), "", ResourceReader.ReadInt32(182004) <> 0) = ResourceReader.ReadInt32(182008) Then
+        If SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtTypeNumber), "", ResourceReader.ReadInt32(182004) <> 0) = ResourceReader.ReadInt32(182008) Then
             Holder009.Invoke(Me.lblCheckNumber, ResourceReader.ReadInt32(182012) <> 0)
         End If
 
         ' _resourceKey decides which reference field is used. The first-reference branch is tested
         ' first. If neither branch matches, txtReference is left unchanged.
-        If (_resourceKey = ResourceReader.ReadInt32(182016)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox)), "", ResourceReader.ReadInt32(182020) <> 0) = ResourceReader.ReadInt32(182024), 1, 0) = ResourceReader.ReadInt32(182028)) Then
-            TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox))
-        ElseIf (If(_resourceKey = ResourceReader.ReadInt32(182032), 1, 0) = ResourceReader.ReadInt32(182036)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReference2)), "", ResourceReader.ReadInt32(182040) <> 0) = ResourceReader.ReadInt32(182044), 1, 0) = ResourceReader.ReadInt32(182048)) Then
-            TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtReference2))
+        If (_resourceKey = ResourceReader.ReadInt32(182016)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtFirstReference)), "", ResourceReader.ReadInt32(182020) <> 0) = ResourceReader.ReadInt32(182024), 1, 0) = ResourceReader.ReadInt32(182028)) Then
+            TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtFirstReference))
+        ElseIf (If(_resourceKey = ResourceReader.ReadInt32(182032), 1, 0) = ResourceReader.ReadInt32(182036)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtSecondReference)), "", ResourceReader.ReadInt32(182040) <> 0) = ResourceReader.ReadInt32(182044), 1, 0) = ResourceReader.ReadInt32(182048)) Then
+            TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtSecondReference))
         End If
 
         If SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)) Then
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.Invoice.chkShowLogo) Then
                 InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(182052) <> 0)
                 AssetHolder2.Invoke(Me.picLogo)
@@ -116,7 +116,7 @@ Partial Public Class arReceiptA4
         phoneLine = String.Empty
         ' The two layouts share the same three-branch shape, which adds both Phone and Mobile,
         ' only Phone, or only Mobile. They differ only in the label strings they use.
-        If If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(182140) Then
+        If If(RecordStore.Product.ArabicLayout, 1, 0) = ResourceReader.ReadInt32(182140) Then
             If (If(SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(182144) <> 0) = ResourceReader.ReadInt32(182148), 1, 0) = ResourceReader.ReadInt32(182152)) And (If(SlotHolder106.Apply(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(182156) <> 0) = ResourceReader.ReadInt32(182160), 1, 0) = ResourceReader.ReadInt32(182164)) Then
                 phoneLine = SharedHolder138.Apply(StringTable2.GetString(295710), RecordStore.Product.Phone, StringTable2.GetString(295725), RecordStore.Product.Mobile)
             ElseIf (If(SlotHolder106.Apply(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(182168) <> 0) = ResourceReader.ReadInt32(182172), 1, 0) = ResourceReader.ReadInt32(182176)) And (SlotHolder106.Apply(RecordStore.Product.Mobile, "", ResourceReader.ReadInt32(182180) <> 0) = ResourceReader.ReadInt32(182184)) Then
@@ -147,7 +147,7 @@ Partial Public Class arReceiptA4
 
         ' In the Arabic layout, the City check chooses between two separator sets for street, area
         ' and city. The non-Arabic layout uses a single separator between all address parts.
-        If If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(182336) Then
+        If If(RecordStore.Product.ArabicLayout, 1, 0) = ResourceReader.ReadInt32(182336) Then
             If SlotHolder106.Apply(SelfHolder042.Apply(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(182340) <> 0) = ResourceReader.ReadInt32(182344) Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(182348))
                 parts(ResourceReader.ReadInt32(182352)) = ""
@@ -197,52 +197,52 @@ Partial Public Class arReceiptA4
         End If
         ProtectedSelfHolder040.Invoke(Me.txtCompanyNote, DayHolder.Apply("", RecordStore.Product.CompanyNote))
 
-        ' invoice holds the same object as ReportContext.ActiveDocument.InvoiceDetail, so the fields
+        ' invoice holds the same object as ReportContext.ActiveDocument.Invoice, so the fields
         ' below read from that one instance.
-        invoice = ReportContext.ActiveDocument.InvoiceDetail
+        invoice = ReportContext.ActiveDocument.Invoice
         ProtectedSelfHolder040.Invoke(Me.txtDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ' The description goes to both txtDescription and rtbDescription. Only rtbDescription's
-        ' visibility is tied to _chkPrintDescription below.
+        ' visibility is tied to chkShowDescription below.
         ClosingHolder.Invoke(Me.rtbDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
-        ProtectedSelfHolder040.Invoke(Me.txtCheckNumber, SelfHolder042.Apply(Holder045.Invoke(invoice._bankRefTextBox)))
+        ProtectedSelfHolder040.Invoke(Me.txtCheckNumber, SelfHolder042.Apply(Holder045.Invoke(invoice.txtTypeNumber)))
         ' txtAmount is blanked explicitly when this check fails, so a value left from an earlier
         ' run is never printed.
-        If SlotHolder078.Apply(PloverHolder.Invoke(invoice.txtAmountPaid), ResourceReader.ReadInt32(182504), ResourceReader.ReadInt32(182508) <> 0) Then
-            ProtectedSelfHolder040.Invoke(Me.txtAmount, SelfHolder042.Apply(Holder045.Invoke(invoice.txtAmountPaid)))
+        If SlotHolder078.Apply(PloverHolder.Invoke(invoice.txtPaidAmount), ResourceReader.ReadInt32(182504), ResourceReader.ReadInt32(182508) <> 0) Then
+            ProtectedSelfHolder040.Invoke(Me.txtAmount, SelfHolder042.Apply(Holder045.Invoke(invoice.txtPaidAmount)))
         Else
             ProtectedSelfHolder040.Invoke(Me.txtAmount, "")
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtName, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(invoice._customerNameTextBox))))
-        ProtectedSelfHolder040.Invoke(Me.txtClient, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(invoice._customerNameTextBox))))
-        ProtectedSelfHolder040.Invoke(Me.txtTaxNumber, DayHolder.Apply("", Holder045.Invoke(invoice._customerTaxIdTextBox)))
+        ProtectedSelfHolder040.Invoke(Me.txtName, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(invoice.txtName))))
+        ProtectedSelfHolder040.Invoke(Me.txtClient, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(invoice.txtClient))))
+        ProtectedSelfHolder040.Invoke(Me.txtTaxNumber, DayHolder.Apply("", Holder045.Invoke(invoice.txtTaxNo)))
         ' txtAddressValue is written only when the check on txtName passes. Otherwise it keeps its
         ' previous text.
-        If SlotHolder078.Apply(PloverHolder.Invoke(invoice._customerNameTextBox), ResourceReader.ReadInt32(182512), ResourceReader.ReadInt32(182516) <> 0) Then
-            ProtectedSelfHolder040.Invoke(Me.txtAddressValue, Holder045.Invoke(invoice._addressTextBox))
+        If SlotHolder078.Apply(PloverHolder.Invoke(invoice.txtName), ResourceReader.ReadInt32(182512), ResourceReader.ReadInt32(182516) <> 0) Then
+            ProtectedSelfHolder040.Invoke(Me.txtAddressValue, Holder045.Invoke(invoice.txtAddress))
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtAccountNumber, DayHolder.Apply("", Holder045.Invoke(invoice.txtBankAccountNo)))
+        ProtectedSelfHolder040.Invoke(Me.txtAccountNumber, DayHolder.Apply("", Holder045.Invoke(invoice.txtAccountNo)))
         ProtectedSelfHolder040.Invoke(Me.txtBankName, DayHolder.Apply("", Holder045.Invoke(invoice._bankComboBox)))
         ' The due date passes through more conversions than the invoice date on the next line
         ' before formatting. Each date uses its own configured DateFormat entry.
-        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoice._dateDuePicker)))), CType(ResourceReader.ReadInt32(182520), DateFormat))))
-        ProtectedSelfHolder040.Invoke(Me.txtInvDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(invoice._dateInvoicePicker), CType(ResourceReader.ReadInt32(182524), DateFormat))))
-        ProtectedSelfHolder040.Invoke(Me.txtPhone, DayHolder.Apply("", Holder045.Invoke(invoice._telephoneTextBox)))
+        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoice.dtpDueDate)))), CType(ResourceReader.ReadInt32(182520), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtInvDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(invoice.dtpInvoiceDate), CType(ResourceReader.ReadInt32(182524), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtPhone, DayHolder.Apply("", Holder045.Invoke(invoice.txtPhone)))
 
         ' Each value field and its label are switched in the same branch, so a field never shows
         ' without its caption. Keep them paired when adding new show/hide options.
-        If BoolConverter.Invoke(invoice._dateDueCheckBox) Then
+        If BoolConverter.Invoke(invoice.chkShowDueDate) Then
             Holder009.Invoke(Me.txtDueDate, ResourceReader.ReadInt32(182528) <> 0)
             Holder009.Invoke(Me.lblDueDate, ResourceReader.ReadInt32(182532) <> 0)
         Else
             Holder009.Invoke(Me.txtDueDate, ResourceReader.ReadInt32(182536) <> 0)
             Holder009.Invoke(Me.lblDueDate, ResourceReader.ReadInt32(182540) <> 0)
         End If
-        If BoolConverter.Invoke(invoice._chkPrintDescription) Then
+        If BoolConverter.Invoke(invoice.chkShowDescription) Then
             Holder009.Invoke(Me.rtbDescription, ResourceReader.ReadInt32(182544) <> 0)
         Else
             Holder009.Invoke(Me.rtbDescription, ResourceReader.ReadInt32(182548) <> 0)
         End If
-        If BoolConverter.Invoke(invoice._dateInvoiceCheckBox) Then
+        If BoolConverter.Invoke(invoice.chkShowDate) Then
             Holder009.Invoke(Me.txtInvDate, ResourceReader.ReadInt32(182552) <> 0)
             Holder009.Invoke(Me.lblInvDate, ResourceReader.ReadInt32(182556) <> 0)
         Else

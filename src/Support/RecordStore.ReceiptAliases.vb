@@ -1,0 +1,346 @@
+Namespace Global.Support
+    Partial Module RecordStore
+        Partial Public Structure DefaultsRecord
+            ' The company's details and print switches under the names that the A4 receipts read them by
+            ' in Defaults: each returns the field that holds it in Product, the company record.
+            Public ReadOnly Property AlternateNotes As String
+                Get
+                    Return Product.AlternateNotes
+                End Get
+            End Property
+
+            Public ReadOnly Property CompanyLegalForm As String
+                Get
+                    Return Product.LegalForm
+                End Get
+            End Property
+
+            Public ReadOnly Property DefaultFooterText As String
+                Get
+                    Return Product.DefaultFooterText
+                End Get
+            End Property
+
+            Public ReadOnly Property Footer As String
+                Get
+                    Return Product.FooterText
+                End Get
+            End Property
+
+            Public ReadOnly Property FooterLine1 As String
+                Get
+                    Return Product.FooterLine1
+                End Get
+            End Property
+
+            Public ReadOnly Property FooterLine2 As String
+                Get
+                    Return Product.FooterLine2
+                End Get
+            End Property
+
+            Public ReadOnly Property FooterNote2 As String
+                Get
+                    Return Product.FooterNote2
+                End Get
+            End Property
+
+            Public ReadOnly Property GstNo As String
+                Get
+                    Return Product.TaxNumber
+                End Get
+            End Property
+
+            Public ReadOnly Property Header1 As String
+                Get
+                    Return Product.HeaderLine1
+                End Get
+            End Property
+
+            Public ReadOnly Property Header2 As String
+                Get
+                    Return Product.HeaderLine2
+                End Get
+            End Property
+
+            Public ReadOnly Property HeaderLine1 As String
+                Get
+                    Return Product.HeaderLine1
+                End Get
+            End Property
+
+            Public ReadOnly Property HeaderLine2 As String
+                Get
+                    Return Product.HeaderLine2
+                End Get
+            End Property
+
+            Public ReadOnly Property IsArabic As Boolean
+                Get
+                    Return Product.UseLocalLabels
+                End Get
+            End Property
+
+            Public ReadOnly Property Notes As String
+                Get
+                    Return Product.Notes
+                End Get
+            End Property
+
+            Public ReadOnly Property NotesText As String
+                Get
+                    Return Product.Notes
+                End Get
+            End Property
+
+            Public ReadOnly Property PrintFooterNote As Boolean
+                Get
+                    Return Product.ShowFooterNote
+                End Get
+            End Property
+
+            Public ReadOnly Property PrintHeaderNote As Boolean
+                Get
+                    Return Product.ShowHeaderNote
+                End Get
+            End Property
+
+            Public ReadOnly Property PrintLogo As Boolean
+                Get
+                    Return Product.ShowLogo
+                End Get
+            End Property
+
+            Public ReadOnly Property ReceiptNote As String
+                Get
+                    Return Product.ReceiptNote
+                End Get
+            End Property
+
+            Public ReadOnly Property ReceiptNoteAlt As String
+                Get
+                    Return Product.ReceiptNoteAlt
+                End Get
+            End Property
+
+            Public ReadOnly Property ReceiptRemarks As String
+                Get
+                    Return Product.ReceiptNotes
+                End Get
+            End Property
+
+            Public ReadOnly Property ReceivedFrom As String
+                Get
+                    Return Product.ReceivedFrom
+                End Get
+            End Property
+
+            Public ReadOnly Property RegNo As String
+                Get
+                    Return Product.RegistrationNo
+                End Get
+            End Property
+
+            Public ReadOnly Property SecondLogoFile As String
+                Get
+                    Return Product.SecondLogoFile
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowBalance As Boolean
+                Get
+                    Return Product.ShowBalance
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowDate As Boolean
+                Get
+                    Return Product.ShowDate
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowGstNo As Boolean
+                Get
+                    Return Product.ShowTaxId
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowHeader1 As Boolean
+                Get
+                    Return Product.ShowHeader1
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowHeader2 As Boolean
+                Get
+                    Return Product.ShowHeader2
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowHeaderLine1 As Boolean
+                Get
+                    Return Product.ShowHeader1
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowHeaderLine2 As Boolean
+                Get
+                    Return Product.ShowHeader2
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowPrintDate As Boolean
+                Get
+                    Return Product.ShowPrintDate
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowRegNo As Boolean
+                Get
+                    Return Product.ShowRegNo
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowSecondLogo As Boolean
+                Get
+                    Return Product.ShowSecondLogo
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowStamp As Boolean
+                Get
+                    Return Product.ShowStamp
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowVatLine As Boolean
+                Get
+                    Return Product.ShowTaxId
+                End Get
+            End Property
+
+            Public ReadOnly Property StampFile As String
+                Get
+                    Return Product.StampFile
+                End Get
+            End Property
+
+            Public ReadOnly Property StampPath As String
+                Get
+                    Return Product.StampFile
+                End Get
+            End Property
+
+            Public ReadOnly Property ZipCode As String
+                Get
+                    Return Product.PostalCode
+                End Get
+            End Property
+        End Structure
+
+        Partial Public Structure ProductRecord
+            ' The company's details under the other names that the A4 receipts read them by.
+            Public ReadOnly Property AddressLine As String
+                Get
+                    Return Address
+                End Get
+            End Property
+
+            Public ReadOnly Property ArabicLayout As Boolean
+                Get
+                    Return UseLocalLabels
+                End Get
+            End Property
+
+            Public ReadOnly Property ArchivoLogo As String
+                Get
+                    Return LogoFile
+                End Get
+            End Property
+
+            Public ReadOnly Property CompanyBranch As String
+                Get
+                    Return Branch
+                End Get
+            End Property
+
+            Public ReadOnly Property DireccionMatriz As String
+                Get
+                    Return Address
+                End Get
+            End Property
+
+            Public ReadOnly Property ImprimirLogo As Boolean
+                Get
+                    Return ShowLogo
+                End Get
+            End Property
+
+            Public ReadOnly Property IsAlternateLayout As Boolean
+                Get
+                    Return FormatoAlternativo
+                End Get
+            End Property
+
+            Public ReadOnly Property Leyenda As String
+                Get
+                    Return LegendText
+                End Get
+            End Property
+
+            Public ReadOnly Property MostrarLeyenda As Boolean
+                Get
+                    Return ShowLegend
+                End Get
+            End Property
+
+            Public ReadOnly Property NombreEmpresa As String
+                Get
+                    Return CompanyName
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowHeaderText As Boolean
+                Get
+                    Return PrintHeaderText
+                End Get
+            End Property
+
+            Public ReadOnly Property SingleLineAddress As String
+                Get
+                    Return Address
+                End Get
+            End Property
+
+            Public ReadOnly Property SubHeaderText As String
+                Get
+                    Return HeaderText2
+                End Get
+            End Property
+
+            Public ReadOnly Property TaxCode As String
+                Get
+                    Return TaxNumber
+                End Get
+            End Property
+
+            Public ReadOnly Property Telephone As String
+                Get
+                    Return Phone
+                End Get
+            End Property
+
+            Public ReadOnly Property UseAlternateFormat As Boolean
+                Get
+                    Return FormatoAlternativo
+                End Get
+            End Property
+
+            Public ReadOnly Property UseLocalLanguage As Boolean
+                Get
+                    Return UseLocalLabels
+                End Get
+            End Property
+        End Structure
+    End Module
+End Namespace
