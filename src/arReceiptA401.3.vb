@@ -18,7 +18,7 @@ Partial Public Class arReceiptA401
             .Orientation = PageOrientation.Portrait
             ' Any index other than 0, 1 or 2 (for example -1) leaves the paper kind at its current
             ' setting.
-            Select Case Support.ReportContext.ActiveDocument.InvoiceDetail._paperSizeComboBox.SelectedIndex
+            Select Case frmInvoiceDetail.DefInstance.cboPrintType.SelectedIndex
                 Case 0
                     .PaperKind = System.Drawing.Printing.PaperKind.DLEnvelope
                 Case 1
@@ -71,55 +71,55 @@ Partial Public Class arReceiptA401
             .txtRemark.Text = ""
             .txtCurrency.Text = ""
 
-            .lblTitle.Text = UCase(Support.ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox.Text)
+            .lblTitle.Text = UCase(frmInvoiceDetail.DefInstance.lblTitle.Text)
         End With
     End Sub
 
     Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         Me.txtItemNo.Text = CStr(_rowCount) & ""
 
-        With Support.ReportContext.ActiveDocument.InvoiceDetail
+        With frmInvoiceDetail.DefInstance
 
-            If .chkCombineDescription.Checked Then
-                Me.txtDescription.Text = Trim(CStr(._dataGridView.Rows(_currentRow).Cells(1).Value)) & "" & Trim(CStr(._dataGridView.Rows(_currentRow).Cells(2).Value))
+            If .cblName.Checked Then
+                Me.txtDescription.Text = Trim(CStr(.grdComm.Rows(_currentRow).Cells(1).Value)) & "" & Trim(CStr(.grdComm.Rows(_currentRow).Cells(2).Value))
             Else
-                Me.txtDescription.Text = Trim(CStr(._dataGridView.Rows(_currentRow).Cells(1).Value))
+                Me.txtDescription.Text = Trim(CStr(.grdComm.Rows(_currentRow).Cells(1).Value))
             End If
 
             ' The remark is appended only when its cell is non-blank and the show-remark box is
             ' checked.
-            If Trim(CStr(._dataGridView.Rows(_currentRow).Cells(3).Value)) <> "" Then
-                If .chkAppendNote.Checked Then
-                    Me.txtDescription.Text = Me.txtDescription.Text & "" & Trim(CStr(._dataGridView.Rows(_currentRow).Cells(3).Value))
+            If Trim(CStr(.grdComm.Rows(_currentRow).Cells(3).Value)) <> "" Then
+                If .chkShowRemark.Checked Then
+                    Me.txtDescription.Text = Me.txtDescription.Text & "" & Trim(CStr(.grdComm.Rows(_currentRow).Cells(3).Value))
                 End If
             End If
 
             ' CDbl raises an error if the cell is empty or not numeric.
-            Me.txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_currentRow).Cells(4).Value), "")
-            Me.txtRemark.Text = Trim(CStr(._dataGridView.Rows(_currentRow).Cells(5).Value))
+            Me.txtQuantity.Text = Format(CDbl(.grdComm.Rows(_currentRow).Cells(4).Value), "")
+            Me.txtRemark.Text = Trim(CStr(.grdComm.Rows(_currentRow).Cells(5).Value))
         End With
 
-        If Support.ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
-            With Support.ReportContext.ActiveDocument.InvoiceDetail
-                Me.txtUnitPrice.Text = Format(CDbl(._dataGridView.Rows(_currentRow).Cells(6).Value), "")
-                If Support.ReportContext.ActiveDocument.InvoiceDetail._discountBahtRadio.Checked Then
-                    Me.txtDiscount.Text = Format(CDbl(._dataGridView.Rows(_currentRow).Cells(7).Value), "")
+        If frmInvoiceDetail.DefInstance.chkPrintAmount.Checked Then
+            With frmInvoiceDetail.DefInstance
+                Me.txtUnitPrice.Text = Format(CDbl(.grdComm.Rows(_currentRow).Cells(6).Value), "")
+                If frmInvoiceDetail.DefInstance.optDiscountAmount.Checked Then
+                    Me.txtDiscount.Text = Format(CDbl(.grdComm.Rows(_currentRow).Cells(7).Value), "")
                 Else
                     ' A percent discount is copied as text without CDbl, so a non-numeric value
                     ' still prints.
-                    Me.txtDiscount.Text = CStr(._dataGridView.Rows(_currentRow).Cells(8).Value & "")
+                    Me.txtDiscount.Text = CStr(.grdComm.Rows(_currentRow).Cells(8).Value & "")
                 End If
-                Me.txtAmount.Text = Format(CDbl(._dataGridView.Rows(_currentRow).Cells(9).Value), "")
+                Me.txtAmount.Text = Format(CDbl(.grdComm.Rows(_currentRow).Cells(9).Value), "")
             End With
             ' The running total adds only rows whose amounts are printed, and it parses the
             ' displayed amount text back into a number.
             _runningTotal += CDbl(Me.txtAmount.Text)
         Else
             ' All three columns show the no-amount label and nothing is totalled.
-            With Support.ReportContext.ActiveDocument.InvoiceDetail
-                Me.txtUnitPrice.Text = .txtEmptyValue.Text
-                Me.txtDiscount.Text = .txtEmptyValue.Text
-                Me.txtAmount.Text = .txtEmptyValue.Text
+            With frmInvoiceDetail.DefInstance
+                Me.txtUnitPrice.Text = .lblNoAmount.Text
+                Me.txtDiscount.Text = .lblNoAmount.Text
+                Me.txtAmount.Text = .lblNoAmount.Text
             End With
         End If
 

@@ -20,12 +20,12 @@ Partial Public Class arReceiptA401
         ' StringTable2. In the other branch, cases 3, 4, 6, 7 and 8 take the user's text from
         ' _headerBillOneTextBox instead. In both branches lblCopy gets one of two strings, depending only
         ' on the case.
-        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(185816)
+        Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkStandardTitle), 1, 0) = ResourceReader.ReadInt32(185816)
         If flag Then
             ' The receipt type is shifted by a value read from resources, and only the results 0
             ' to 8 are handled. Any other result falls through with no Case Else, so lblTitle and
             ' lblCopy keep whatever text they already had.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(185820)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(185820)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
@@ -55,7 +55,7 @@ Partial Public Class arReceiptA401
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
             End Select
         Else
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(185824)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(185824)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
@@ -88,28 +88,28 @@ Partial Public Class arReceiptA401
 
         ' Holder009 is called only when the test passes, so lblReference is never switched back
         ' here. On other paths it keeps its designer state.
-        flag = SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox), "", ResourceReader.ReadInt32(185828) <> 0) = ResourceReader.ReadInt32(185832)
+        flag = SlotHolder106.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference), "", ResourceReader.ReadInt32(185828) <> 0) = ResourceReader.ReadInt32(185832)
         If flag Then Holder009.Invoke(lblReference, ResourceReader.ReadInt32(185836) <> 0)
 
         ' Header note 1 is used when _resourceKey matches one resource value and the note's test
         ' passes. Note 2 is tried only when that fails. If neither applies, lblHeaderNote is not
         ' touched and keeps its designed text.
-        flag = (_resourceKey = ResourceReader.ReadInt32(185840)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(185844) <> 0) = ResourceReader.ReadInt32(185848), 1, 0) = ResourceReader.ReadInt32(185852))
+        flag = (_resourceKey = ResourceReader.ReadInt32(185840)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote1)), "", ResourceReader.ReadInt32(185844) <> 0) = ResourceReader.ReadInt32(185848), 1, 0) = ResourceReader.ReadInt32(185852))
         If flag Then
-            TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
+            TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote1))
         Else
-            flag = (If(_resourceKey = ResourceReader.ReadInt32(185856), 1, 0) = ResourceReader.ReadInt32(185860)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(185864) <> 0) = ResourceReader.ReadInt32(185868), 1, 0) = ResourceReader.ReadInt32(185872))
-            If flag Then TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
+            flag = (If(_resourceKey = ResourceReader.ReadInt32(185856), 1, 0) = ResourceReader.ReadInt32(185860)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote2)), "", ResourceReader.ReadInt32(185864) <> 0) = ResourceReader.ReadInt32(185868), 1, 0) = ResourceReader.ReadInt32(185872))
+            If flag Then TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote2))
         End If
 
-        ' With the product logo present and _showLogoCheckBox checked, picLogo loads that file and the
+        ' With the product logo present and chkShowLogo checked, picLogo loads that file and the
         ' four company text boxes are left as designed. Every other path uses either the second
         ' path or LogoImageHolder.LogoImage, and then resizes the company boxes with values read
         ' from resources.
-        flag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
+        flag = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim check As Boolean
         If flag Then
-            check = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            check = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
             If check Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(185876) <> 0)
@@ -150,13 +150,13 @@ Partial Public Class arReceiptA401
         ' the name, a separator, the branch and a closing string. The array size and every index
         ' are read from resources. The size must cover the highest index, or the assignment throws
         ' IndexOutOfRangeException.
-        check = If(SlotHolder106.Apply(RecordStore.Product.Branch, "", ResourceReader.ReadInt32(185928) <> 0) = ResourceReader.ReadInt32(185932), 1, 0) = ResourceReader.ReadInt32(185936)
+        check = If(SlotHolder106.Apply(RecordStore.Product.CompanyBranch, "", ResourceReader.ReadInt32(185928) <> 0) = ResourceReader.ReadInt32(185932), 1, 0) = ResourceReader.ReadInt32(185936)
         If check Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(185940))
             parts(ResourceReader.ReadInt32(185944)) = ""
             parts(ResourceReader.ReadInt32(185948)) = SelfHolder042.Apply(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(185952)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(185956)) = RecordStore.Product.Branch
+            parts(ResourceReader.ReadInt32(185956)) = RecordStore.Product.CompanyBranch
             parts(ResourceReader.ReadInt32(185960)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(txtCompanyName, SharedHolder031.Apply(parts))
         Else
@@ -170,7 +170,7 @@ Partial Public Class arReceiptA401
         poText = String.Empty
         ' The alternate format and the standard one build the same PO/job combinations, but each
         ' uses its own set of label strings.
-        check = If(RecordStore.Product.FormatoAlternativo, 1, 0) = ResourceReader.ReadInt32(185964)
+        check = If(RecordStore.Product.UseAlternateFormat, 1, 0) = ResourceReader.ReadInt32(185964)
         If check Then
             flag = (If(SlotHolder106.Apply(RecordStore.Product.PONumber, "", ResourceReader.ReadInt32(185968) <> 0) = ResourceReader.ReadInt32(185972), 1, 0) = ResourceReader.ReadInt32(185976)) And (If(SlotHolder106.Apply(RecordStore.Product.JobNumber, "", ResourceReader.ReadInt32(185980) <> 0) = ResourceReader.ReadInt32(185984), 1, 0) = ResourceReader.ReadInt32(185988))
             If flag Then
@@ -220,7 +220,7 @@ Partial Public Class arReceiptA401
         ' There are three address layouts. The alternate format uses one of two, chosen by
         ' comparing City with a fixed string, and they differ only in the separator strings. The
         ' standard format uses its own separators. All three put poText in the final slot.
-        check = If(RecordStore.Product.FormatoAlternativo, 1, 0) = ResourceReader.ReadInt32(186160)
+        check = If(RecordStore.Product.UseAlternateFormat, 1, 0) = ResourceReader.ReadInt32(186160)
         If check Then
             flag = SlotHolder106.Apply(SelfHolder042.Apply(RecordStore.Product.City), StringTable2.GetString(109006), ResourceReader.ReadInt32(186164) <> 0) = ResourceReader.ReadInt32(186168)
             If flag Then
@@ -275,13 +275,13 @@ Partial Public Class arReceiptA401
         ProtectedSelfHolder040.Invoke(txtCompanyEmail, DayHolder.Apply("", RecordStore.Product.Email))
 
         ' From here on the form is read through detailForm. The steps above read
-        ' ReportContext.ActiveDocument.InvoiceDetail on every access.
-        detailForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Apply(Holder045.Invoke(detailForm._invoiceIdTextBox)))
+        ' ReportContext.ActiveDocument.frmInvoiceDetail on every access.
+        detailForm = ReportContext.ActiveDocument.frmInvoiceDetail
+        ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReceiptNumber)))
         ' The barcode carries the same receipt number text as txtReceiptNumber. Only the barcode's
         ' state follows chkShowReceiptNumber below, and txtReceiptNumber is never toggled.
-        ClosingHolder.Invoke(barcodeReceiptNumber, SelfHolder042.Apply(Holder045.Invoke(detailForm._invoiceIdTextBox)))
-        ProtectedSelfHolder040.Invoke(txtReference, SelfHolder042.Apply(Holder045.Invoke(detailForm._referenceDocTextBox)))
+        ClosingHolder.Invoke(barcodeReceiptNumber, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReceiptNumber)))
+        ProtectedSelfHolder040.Invoke(txtReference, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReference)))
         ' The amount from the form is printed only when this test passes. Otherwise txtAmount is
         ' cleared rather than left with its designed text.
         check = SlotHolder078.Apply(PloverHolder.Invoke(detailForm._grandTotalTextBox), ResourceReader.ReadInt32(186328), ResourceReader.ReadInt32(186332) <> 0)
@@ -290,21 +290,21 @@ Partial Public Class arReceiptA401
         Else
             ProtectedSelfHolder040.Invoke(txtAmount, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtPaymentMethod, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(detailForm._payMethodComboBox))))
+        ProtectedSelfHolder040.Invoke(txtPaymentMethod, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(detailForm.txtPaymentMethod))))
         ProtectedSelfHolder040.Invoke(txtBank, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(detailForm._bankComboBox))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Apply("", Holder045.Invoke(detailForm.txtAmountInWords)))
         ' txtPaymentDetails is filled only when the payment method passes this test. Otherwise it
         ' keeps whatever text it already holds.
-        check = SlotHolder078.Apply(PloverHolder.Invoke(detailForm._payMethodComboBox), ResourceReader.ReadInt32(186336), ResourceReader.ReadInt32(186340) <> 0)
+        check = SlotHolder078.Apply(PloverHolder.Invoke(detailForm.txtPaymentMethod), ResourceReader.ReadInt32(186336), ResourceReader.ReadInt32(186340) <> 0)
         If check Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(detailForm._remarkTextBox))
-        ProtectedSelfHolder040.Invoke(txtReceivedFrom, DayHolder.Apply("", Holder045.Invoke(detailForm._customerNameTextBox)))
-        ProtectedSelfHolder040.Invoke(txtTowards, DayHolder.Apply("", Holder045.Invoke(detailForm.txtPurpose)))
+        ProtectedSelfHolder040.Invoke(txtReceivedFrom, DayHolder.Apply("", Holder045.Invoke(detailForm.txtReceivedFrom)))
+        ProtectedSelfHolder040.Invoke(txtTowards, DayHolder.Apply("", Holder045.Invoke(detailForm.txtTowards)))
         ' The receipt date goes through several conversions before formatting, while the cheque
         ' date is formatted straight from its picker. Each uses its own DateFormat read from
         ' resources.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(detailForm._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(186344), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(detailForm.dtpReceiptDate)))), CType(ResourceReader.ReadInt32(186344), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(detailForm._datePaidPicker), CType(ResourceReader.ReadInt32(186348), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(detailForm._remarkTextBox)))
+        ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(detailForm.txtRemarks)))
 
         ' Each checkbox only chooses which resource flag is passed to Holder009. The values being
         ' bound above are set whether or not the field is shown.
@@ -317,7 +317,7 @@ Partial Public Class arReceiptA401
 
         ' The date text and its label are always given the same pair of flags, so they switch
         ' together.
-        check = BoolConverter.Invoke(detailForm._dateInvoiceCheckBox)
+        check = BoolConverter.Invoke(detailForm.chkShowReceiptDate)
         If check Then
             Holder009.Invoke(txtReceiptDate, ResourceReader.ReadInt32(186360) <> 0)
             Holder009.Invoke(lblReceiptDate, ResourceReader.ReadInt32(186364) <> 0)

@@ -128,7 +128,7 @@ Partial Public Class arReceiptA401
     ''' created. A fractional number is rounded to the nearest even whole number, so 2.5 becomes 2
     ''' and 3.5 becomes 4.
     ''' </summary>
-    Private _recordCount As Integer = Convert.ToInt32(Global.Support.ReportContext.ActiveDocument.Settings.rowReportTemplate.NumberOfCopy)
+    Private _recordCount As Integer = Convert.ToInt32(AppSetting.rowReportTemplate.NumberOfCopy)
 
     ''' <summary>
     ''' In Visual Basic, field initializers run after MyBase.New and before InitializeComponent. The
