@@ -18,7 +18,7 @@ Partial Public Class arReceiptA402
 
         ' A report type other than these three leaves the paper kind as it already stands on
         ' the page settings.
-        Select Case Support.ReportContext.ActiveDocument.Settings.ReportTypeName
+        Select Case Support.ReportContext.ActiveDocument.CurrentModule.ReportTypeName
             Case "A4"
                 ps.PaperKind = CType(Support.ResourceReader.ReadInt32(189368), System.Drawing.Printing.PaperKind)
             Case "A5"
@@ -69,7 +69,7 @@ Partial Public Class arReceiptA402
         lblFileNumber.Text = Support.StringTable2.GetString(232)
         ' Relies on the same active document and current module that chose the paper size
         ' above.
-        txtValue.Text = Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Settings.ValueText))
+        txtValue.Text = Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CurrentModule.ValueText))
     End Sub
 
 End Class

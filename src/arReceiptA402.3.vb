@@ -13,48 +13,48 @@ Partial Public Class arReceiptA402
         ProtectedSelfHolder040.Invoke(fldItemNo, DayHolder.Invoke(SelfHolder007.Invoke(_pageNumber), StringTable2.GetString(3425)))
 
         With ReportContext.ActiveDocument.InvoiceDetail
-            If BoolConverter.Invoke(._showIdCheckBox) Then
-                ProtectedSelfHolder040.Invoke(fldItemDesc, InstanceHolder095.Invoke(SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189388))))), StringTable2.GetString(69588), SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189392)))))))
+            If BoolConverter.Invoke(.ShowPartNumber) Then
+                ProtectedSelfHolder040.Invoke(fldItemDesc, InstanceHolder095.Invoke(SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189388))))), StringTable2.GetString(69588), SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189392)))))))
             Else
-                ProtectedSelfHolder040.Invoke(fldItemDesc, SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189396))))))
+                ProtectedSelfHolder040.Invoke(fldItemDesc, SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189396))))))
             End If
 
             ' The note is added to the description already written above, so this step must come
             ' after the description is set.
-            If If(SlotHolder106.Invoke(SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189400))))), "", ResourceReader.ReadInt32(189404) <> 0) = ResourceReader.ReadInt32(189408), 1, 0) = ResourceReader.ReadInt32(189412) Then
-                If BoolConverter.Invoke(.chkAppendNote) Then
-                    ProtectedSelfHolder040.Invoke(fldItemDesc, InstanceHolder095.Invoke(TextConverter.Invoke(fldItemDesc), StringTable2.GetString(130359), SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189416)))))))
+            If If(SlotHolder106.Invoke(SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189400))))), "", ResourceReader.ReadInt32(189404) <> 0) = ResourceReader.ReadInt32(189408), 1, 0) = ResourceReader.ReadInt32(189412) Then
+                If BoolConverter.Invoke(.ShowItemNote) Then
+                    ProtectedSelfHolder040.Invoke(fldItemDesc, InstanceHolder095.Invoke(TextConverter.Invoke(fldItemDesc), StringTable2.GetString(130359), SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189416)))))))
                 End If
             End If
 
-            ProtectedSelfHolder040.Invoke(fldQty, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189420)))), StringTable2.GetString(9062)))
-            ProtectedSelfHolder040.Invoke(fldUnit, SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189424))))))
+            ProtectedSelfHolder040.Invoke(fldQty, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189420)))), StringTable2.GetString(9062)))
+            ProtectedSelfHolder040.Invoke(fldUnit, SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189424))))))
         End With
 
-        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney) Then
+        If BoolConverter.Invoke(frmInvoiceDetail.ShowPrices) Then
             With ReportContext.ActiveDocument.InvoiceDetail
-                ProtectedSelfHolder040.Invoke(fldPrice, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189428)))), StringTable2.GetString(9062)))
-                If BatchHolder2.Invoke(ReportContext.ActiveDocument.InvoiceDetail._vatIncludeCheckBox) Then
-                    ProtectedSelfHolder040.Invoke(fldTax, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189432)))), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(fldPrice, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189428)))), StringTable2.GetString(9062)))
+                If BatchHolder2.Invoke(frmInvoiceDetail.TaxIncluded) Then
+                    ProtectedSelfHolder040.Invoke(fldTax, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189432)))), StringTable2.GetString(9062)))
                 Else
                     ' This branch works the tax out from other cells of the row instead of reading
                     ' a tax cell.
-                    ProtectedSelfHolder040.Invoke(fldTax, StaffRoster.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189436)))) * SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189440)))) / ResourceReader.ReadDouble(189444) * MemoryPool.Invoke(LedgerHolder.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189452)))))))
+                    ProtectedSelfHolder040.Invoke(fldTax, StaffRoster.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189436)))) * SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189440)))) / ResourceReader.ReadDouble(189444) * MemoryPool.Invoke(LedgerHolder.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189452)))))))
                 End If
                 ' The line amount adds the tax read back from fldTax's text, so fldTax must be
                 ' filled first.
-                ProtectedSelfHolder040.Invoke(fldAmount, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(._dataGridView), _lineNumber)), ResourceReader.ReadInt32(189456)))) + DoubleConverter.Invoke(TextConverter.Invoke(fldTax)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(fldAmount, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189456)))) + DoubleConverter.Invoke(TextConverter.Invoke(fldTax)), StringTable2.GetString(9062)))
             End With
             ' This is parsed from the formatted amount text, so the total uses the printed value.
             ' It only grows when prices are shown.
             _runningTotal = _runningTotal + DoubleConverter.Invoke(TextConverter.Invoke(fldAmount))
         Else
-            ' When prices are hidden, all three fields show txtEmptyValue and the running total is
+            ' When prices are hidden, all three fields show BlankAmount and the running total is
             ' left unchanged.
             With ReportContext.ActiveDocument.InvoiceDetail
-                ProtectedSelfHolder040.Invoke(fldPrice, Holder045.Invoke(.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(fldTax, Holder045.Invoke(.txtEmptyValue))
-                ProtectedSelfHolder040.Invoke(fldAmount, Holder045.Invoke(.txtEmptyValue))
+                ProtectedSelfHolder040.Invoke(fldPrice, Holder045.Invoke(.BlankAmount))
+                ProtectedSelfHolder040.Invoke(fldTax, Holder045.Invoke(.BlankAmount))
+                ProtectedSelfHolder040.Invoke(fldAmount, Holder045.Invoke(.BlankAmount))
             End With
         End If
 

@@ -39,39 +39,39 @@ Partial Public Class arReceiptA402
 
             oDetailForm = ReportContext.ActiveDocument.InvoiceDetail
 
-            If oDetailForm._chkShowDetail.Checked Then
+            If oDetailForm.chkDetailed.Checked Then
                 ' CDbl throws on empty or non-numeric text, so every amount box on the form
                 ' must hold a number whenever the detailed option is checked.
-                Me.txtTotal.Text = Format(CDbl(oDetailForm._grandTotalTextBox.Text), StringTable2.GetString(9062))
-                Me.txtAmountPaid.Text = Format(CDbl(oDetailForm.txtAmountPaid.Text), StringTable2.GetString(9062))
-                Me.lblReceivedFrom.Text = StringTable2.GetString(295484) & oDetailForm._customerNameTextBox.Text & StringTable2.GetString(10647)
-                Me.txtDiscount.Text = Format(CDbl(oDetailForm._discountTextBox.Text), StringTable2.GetString(9062))
-                Me.txtAdvance.Text = Format(CDbl(oDetailForm._signMoneyTextBox.Text), StringTable2.GetString(9062))
+                Me.txtTotal.Text = Format(CDbl(oDetailForm.txtTotal.Text), StringTable2.GetString(9062))
+                Me.txtAmountPaid.Text = Format(CDbl(oDetailForm.txtPaid.Text), StringTable2.GetString(9062))
+                Me.lblReceivedFrom.Text = StringTable2.GetString(295484) & oDetailForm.txtCustomer.Text & StringTable2.GetString(10647)
+                Me.txtDiscount.Text = Format(CDbl(oDetailForm.txtDiscount.Text), StringTable2.GetString(9062))
+                Me.txtAdvance.Text = Format(CDbl(oDetailForm.txtDeposit.Text), StringTable2.GetString(9062))
 
-                If oDetailForm._paymentTypeComboBox.SelectedIndex = ResourceReader.ReadInt32(189472) Then
+                If oDetailForm.cboPaymentType.SelectedIndex = ResourceReader.ReadInt32(189472) Then
                     ' Balance is parsed back from the already formatted receipt texts, so any
                     ' rounding in the format string carries into it. Example: total 1000, paid
                     ' 600, discount 50, advance 100 gives 250 here. The other branch ignores
                     ' the advance and gives 350.
-                    Me.txtBalance.Text = Format(CDbl(oDetailForm._grandTotalTextBox.Text) - CDbl(Me.txtAmountPaid.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
+                    Me.txtBalance.Text = Format(CDbl(oDetailForm.txtTotal.Text) - CDbl(Me.txtAmountPaid.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
                 Else
-                    Me.txtBalance.Text = Format(CDbl(oDetailForm._grandTotalTextBox.Text) - CDbl(Me.txtAmountPaid.Text) - CDbl(Me.txtDiscount.Text), StringTable2.GetString(9062))
+                    Me.txtBalance.Text = Format(CDbl(oDetailForm.txtTotal.Text) - CDbl(Me.txtAmountPaid.Text) - CDbl(Me.txtDiscount.Text), StringTable2.GetString(9062))
                 End If
 
-                Me.txtAmountReceived.Text = Format(CDbl(oDetailForm.txtAmountPaid.Text), StringTable2.GetString(9062))
+                Me.txtAmountReceived.Text = Format(CDbl(oDetailForm.txtAmountReceived.Text), StringTable2.GetString(9062))
                 ' Words come from the formatted received amount, so they match the printed
                 ' figure rather than the raw form value.
                 Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(Me.txtAmountReceived.Text)))
 
                 If oDetailForm._printRemarkCheckBox.Checked Then
-                    Me.txtNotes.Text = "" & Trim(Replace(oDetailForm._remarkTextBox.Text, StringTable2.GetString(232), ""))
+                    Me.txtNotes.Text = "" & Trim(Replace(oDetailForm.txtNotes.Text, StringTable2.GetString(232), ""))
                 Else
                     Me.txtNotes.Text = ""
                 End If
 
                 ' Only indexes 0 to 4 are handled. Any other index leaves the mode boxes as
                 ' they were. Cheque date and bank name are copied only for indexes 2 to 4.
-                Select Case oDetailForm._payMethodComboBox.SelectedIndex
+                Select Case oDetailForm.cboPaymentMode.SelectedIndex
                     Case 0
                         Me.chkCash.Checked = ResourceReader.ReadInt32(189476) <> 0
                         Me.chkCheque.Checked = ResourceReader.ReadInt32(189480) <> 0
@@ -88,7 +88,7 @@ Partial Public Class arReceiptA402
                         Me.chkCard.Checked = ResourceReader.ReadInt32(189516) <> 0
                         Me.chkTransfer.Checked = ResourceReader.ReadInt32(189520) <> 0
                         Me.txtChequeDate.Text = oDetailForm._datePaidPicker.Text
-                        Me.txtBankName.Text = oDetailForm._bankComboBox.Text
+                        Me.txtBankName.Text = oDetailForm.txtBankName.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(189524) <> 0
                         Me.lblBankName.Visible = ResourceReader.ReadInt32(189528) <> 0
                     Case 3
@@ -97,7 +97,7 @@ Partial Public Class arReceiptA402
                         Me.chkCard.Checked = ResourceReader.ReadInt32(189540) <> 0
                         Me.chkTransfer.Checked = ResourceReader.ReadInt32(189544) <> 0
                         Me.txtChequeDate.Text = oDetailForm._datePaidPicker.Text
-                        Me.txtBankName.Text = oDetailForm._bankComboBox.Text
+                        Me.txtBankName.Text = oDetailForm.txtBankName.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(189548) <> 0
                         Me.lblBankName.Visible = ResourceReader.ReadInt32(189552) <> 0
                     Case 4
@@ -106,22 +106,22 @@ Partial Public Class arReceiptA402
                         Me.chkCard.Checked = ResourceReader.ReadInt32(189564) <> 0
                         Me.chkTransfer.Checked = ResourceReader.ReadInt32(189568) <> 0
                         Me.txtChequeDate.Text = oDetailForm._datePaidPicker.Text
-                        Me.txtBankName.Text = oDetailForm._bankComboBox.Text
+                        Me.txtBankName.Text = oDetailForm.txtBankName.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(189572) <> 0
                         Me.lblBankName.Visible = ResourceReader.ReadInt32(189576) <> 0
                 End Select
 
-                Me.txtReference.Text = oDetailForm._referenceDocTextBox.Text
+                Me.txtReference.Text = oDetailForm.txtReference.Text
             Else
                 ' Summary mode puts the same default text in every amount and prints no amount
                 ' in words.
-                Me.txtTotal.Text = oDetailForm.txtEmptyValue.Text
-                Me.txtAmountPaid.Text = oDetailForm.txtEmptyValue.Text
-                Me.lblReceivedFrom.Text = StringTable2.GetString(295484) & oDetailForm._customerNameTextBox.Text & StringTable2.GetString(10647)
-                Me.txtDiscount.Text = oDetailForm.txtEmptyValue.Text
-                Me.txtAdvance.Text = oDetailForm.txtEmptyValue.Text
-                Me.txtBalance.Text = oDetailForm.txtEmptyValue.Text
-                Me.txtAmountReceived.Text = oDetailForm.txtEmptyValue.Text
+                Me.txtTotal.Text = oDetailForm.txtDefaultValue.Text
+                Me.txtAmountPaid.Text = oDetailForm.txtDefaultValue.Text
+                Me.lblReceivedFrom.Text = StringTable2.GetString(295484) & oDetailForm.txtCustomer.Text & StringTable2.GetString(10647)
+                Me.txtDiscount.Text = oDetailForm.txtDefaultValue.Text
+                Me.txtAdvance.Text = oDetailForm.txtDefaultValue.Text
+                Me.txtBalance.Text = oDetailForm.txtDefaultValue.Text
+                Me.txtAmountReceived.Text = oDetailForm.txtDefaultValue.Text
                 Me.txtAmountInWords.Text = ""
             End If
 
@@ -150,31 +150,31 @@ Partial Public Class arReceiptA402
                 Me.picSignature.Visible = ResourceReader.ReadInt32(189600) <> 0
             End If
 
-            If RecordStore.Product.PrintHeaderText Then
+            If RecordStore.Product.ShowHeaderText Then
                 ' The header is set only when the trimmed text's emptiness equals the stored
                 ' flag. If they differ, the label keeps its designed text and font.
-                If (Trim(RecordStore.Product.HeaderText1) = "") = (ResourceReader.ReadInt32(189612) <> 0) Then
-                    Me.lblHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText1 & StringTable2.GetString(24774)
+                If (Trim(RecordStore.Product.HeaderText) = "") = (ResourceReader.ReadInt32(189612) <> 0) Then
+                    Me.lblHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText & StringTable2.GetString(24774)
                     Me.lblHeader.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189616))
                 End If
             End If
 
             If RecordStore.Product.ShowSubHeader Then
-                Me.lblSubHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText2 & StringTable2.GetString(24774)
+                Me.lblSubHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.SubHeaderText & StringTable2.GetString(24774)
                 Me.lblSubHeader.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189620))
             End If
 
             ' The header date needs both the product setting and the form checkbox. The footer
             ' date below needs only the checkbox.
             If RecordStore.Product.ShowDate Then
-                If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
-                    Me.lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
+                    Me.lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
                     Me.lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189624))
                 End If
             End If
 
-            If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
-                Me.lblFooterDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+            If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
+                Me.lblFooterDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
                 Me.lblFooterDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189628))
             End If
 
@@ -186,11 +186,11 @@ Partial Public Class arReceiptA402
 
         ' This reads the active document even in the blank branch, so that form must exist
         ' when no invoice number is set.
-        nPaymentType = ReportContext.ActiveDocument.InvoiceDetail._paymentTypeComboBox.SelectedIndex
+        nPaymentType = ReportContext.ActiveDocument.InvoiceDetail.cboPaymentType.SelectedIndex
         If nPaymentType = ResourceReader.ReadInt32(189632) Then
-            Me.lblReceiptNumber.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.lblReceiptNumber.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & StringTable2.GetString(10647)
         Else
-            Me.lblReceiptNumber.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.lblReceiptNumber.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & StringTable2.GetString(10647)
         End If
 
         Me.txtAddress.Text = "" & Trim(RecordStore.Product.Address)
