@@ -39,55 +39,55 @@ Partial Public Class arReceiptA403
         Else
             objInvoice = ReportContext.ActiveDocument.InvoiceDetail
 
-            rst = objInvoice._chkPrintMoney.Checked
+            rst = objInvoice.chkShowAmounts.Checked
             If rst Then
                 ' CDbl raises an exception when the form field holds empty or non-numeric text,
                 ' which stops the report start.
-                txtInvoiceAmount.Text = Format(CDbl(objInvoice._grandTotalTextBox.Text), StringTable2.GetString(9062))
-                txtDeposit.Text = Format(CDbl(objInvoice._signMoneyTextBox.Text), StringTable2.GetString(9062))
+                txtInvoiceAmount.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text), StringTable2.GetString(9062))
+                txtDeposit.Text = Format(CDbl(objInvoice.txtDeposit.Text), StringTable2.GetString(9062))
                 lblCurrency.Text = StringTable2.GetString(295484) & objInvoice.txtCurrency.Text & StringTable2.GetString(10647)
-                txtDiscount.Text = Format(CDbl(objInvoice._discountTextBox.Text), StringTable2.GetString(9062))
+                txtDiscount.Text = Format(CDbl(objInvoice.txtDiscount.Text), StringTable2.GetString(9062))
                 txtAdjustment.Text = Format(CDbl(objInvoice.txtAdjustment.Text), StringTable2.GetString(9062))
 
                 ' The adjustment is subtracted only for the receipt type matched here. For
                 ' example, invoice 1000, deposit 200, discount 50 and adjustment 30 give a balance
                 ' of 720 for that type and 750 for any other.
-                rst = objInvoice.cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(193668)
+                rst = objInvoice.cboReceiptType.SelectedIndex = ResourceReader.ReadInt32(193668)
                 If rst Then
                     ' Deposit, discount and adjustment are read back from the report fields just
                     ' formatted, so their format must stay readable by CDbl.
-                    txtBalance.Text = Format(CDbl(objInvoice._grandTotalTextBox.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text) - CDbl(txtAdjustment.Text), StringTable2.GetString(9062))
+                    txtBalance.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text) - CDbl(txtAdjustment.Text), StringTable2.GetString(9062))
                 Else
-                    txtBalance.Text = Format(CDbl(objInvoice._grandTotalTextBox.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
+                    txtBalance.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                 End If
 
-                txtAmountReceived.Text = Format(CDbl(objInvoice.txtAmountPaid.Text), StringTable2.GetString(9062))
+                txtAmountReceived.Text = Format(CDbl(objInvoice.txtAmountReceived.Text), StringTable2.GetString(9062))
                 ' CStr(CDbl(...)) turns the formatted text back into plain digits before
                 ' conversion. For example, a value of 1250.50 becomes "1250.5".
                 txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtAmountReceived.Text)))
             Else
                 ' With amounts hidden, each field shows the form's blank-amount text, but the
                 ' currency label is still filled.
-                txtInvoiceAmount.Text = objInvoice.txtEmptyValue.Text
-                txtDeposit.Text = objInvoice.txtEmptyValue.Text
+                txtInvoiceAmount.Text = objInvoice.txtBlankAmount.Text
+                txtDeposit.Text = objInvoice.txtBlankAmount.Text
                 lblCurrency.Text = StringTable2.GetString(295484) & objInvoice.txtCurrency.Text & StringTable2.GetString(10647)
-                txtDiscount.Text = objInvoice.txtEmptyValue.Text
-                txtAdjustment.Text = objInvoice.txtEmptyValue.Text
-                txtBalance.Text = objInvoice.txtEmptyValue.Text
-                txtAmountReceived.Text = objInvoice.txtEmptyValue.Text
+                txtDiscount.Text = objInvoice.txtBlankAmount.Text
+                txtAdjustment.Text = objInvoice.txtBlankAmount.Text
+                txtBalance.Text = objInvoice.txtBlankAmount.Text
+                txtAmountReceived.Text = objInvoice.txtBlankAmount.Text
                 txtAmountInWords.Text = ""
             End If
 
-            rst = objInvoice._printRemarkCheckBox.Checked
+            rst = objInvoice.chkShowRemarks.Checked
             If rst Then
-                txtRemarks.Text = "" & Trim(objInvoice._remarkTextBox.Text.Replace(StringTable2.GetString(232), ""))
+                txtRemarks.Text = "" & Trim(objInvoice.txtRemarks.Text.Replace(StringTable2.GetString(232), ""))
             Else
                 txtRemarks.Text = ""
             End If
 
             ' Only layouts 0 to 4 set label visibility. Any other index leaves the designed
             ' defaults, and payment method and cheque number are copied only for layouts 2 to 4.
-            Select Case objInvoice._printFormatComboBox.SelectedIndex
+            Select Case objInvoice.cboLayout.SelectedIndex
                 Case 0
                     lblSection1.Visible = ResourceReader.ReadInt32(193672) <> 0
                     lblSection2.Visible = ResourceReader.ReadInt32(193676) <> 0
@@ -103,8 +103,8 @@ Partial Public Class arReceiptA403
                     lblSection2.Visible = ResourceReader.ReadInt32(193708) <> 0
                     lblSection3.Visible = ResourceReader.ReadInt32(193712) <> 0
                     lblSection4.Visible = ResourceReader.ReadInt32(193716) <> 0
-                    txtPaymentMethod.Text = objInvoice._payMethodComboBox.Text
-                    txtChequeNo.Text = objInvoice._bankRefTextBox.Text
+                    txtPaymentMethod.Text = objInvoice.cboPaymentMethod.Text
+                    txtChequeNo.Text = objInvoice.txtChequeNo.Text
                     lblPaymentMethod.Visible = ResourceReader.ReadInt32(193720) <> 0
                     lblChequeNo.Visible = ResourceReader.ReadInt32(193724) <> 0
                 Case 3
@@ -112,8 +112,8 @@ Partial Public Class arReceiptA403
                     lblSection2.Visible = ResourceReader.ReadInt32(193732) <> 0
                     lblSection3.Visible = ResourceReader.ReadInt32(193736) <> 0
                     lblSection4.Visible = ResourceReader.ReadInt32(193740) <> 0
-                    txtPaymentMethod.Text = objInvoice._payMethodComboBox.Text
-                    txtChequeNo.Text = objInvoice._bankRefTextBox.Text
+                    txtPaymentMethod.Text = objInvoice.cboPaymentMethod.Text
+                    txtChequeNo.Text = objInvoice.txtChequeNo.Text
                     lblPaymentMethod.Visible = ResourceReader.ReadInt32(193744) <> 0
                     lblChequeNo.Visible = ResourceReader.ReadInt32(193748) <> 0
                 Case 4
@@ -121,16 +121,16 @@ Partial Public Class arReceiptA403
                     lblSection2.Visible = ResourceReader.ReadInt32(193756) <> 0
                     lblSection3.Visible = ResourceReader.ReadInt32(193760) <> 0
                     lblSection4.Visible = ResourceReader.ReadInt32(193764) <> 0
-                    txtPaymentMethod.Text = objInvoice._payMethodComboBox.Text
-                    txtChequeNo.Text = objInvoice._bankRefTextBox.Text
+                    txtPaymentMethod.Text = objInvoice.cboPaymentMethod.Text
+                    txtChequeNo.Text = objInvoice.txtChequeNo.Text
                     lblPaymentMethod.Visible = ResourceReader.ReadInt32(193768) <> 0
                     lblChequeNo.Visible = ResourceReader.ReadInt32(193772) <> 0
             End Select
 
-            txtReceivedFrom.Text = objInvoice._customerNameTextBox.Text
+            txtReceivedFrom.Text = objInvoice.txtReceivedFrom.Text
 
             ' Logo
-            rst = RecordStore.Product.ShowLogo
+            rst = RecordStore.Defaults.ShowLogo
             If rst Then
                 ' The file is checked before loading, so a missing logo changes only the
                 ' visibility and no load is attempted.
@@ -146,11 +146,11 @@ Partial Public Class arReceiptA403
             End If
 
             ' Stamp
-            blnFound = RecordStore.Product.ShowStamp
+            blnFound = RecordStore.Defaults.ShowStamp
             If blnFound Then
-                rst = File.Exists(DatabaseModule.MessageText & RecordStore.Product.StampFile)
+                rst = File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.StampFile)
                 If rst Then
-                    picStamp.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.StampFile)
+                    picStamp.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.StampFile)
                     picStamp.Visible = ResourceReader.ReadInt32(193788) <> 0
                 Else
                     picStamp.Visible = ResourceReader.ReadInt32(193792) <> 0
@@ -160,26 +160,26 @@ Partial Public Class arReceiptA403
             End If
 
             ' Registration No
-            blnFound = RecordStore.Product.ShowRegNo
+            blnFound = RecordStore.Defaults.ShowRegNo
             If blnFound Then
                 ' The label is filled only when the emptiness of the registration number agrees
                 ' with the configured flag.
-                rst = ((RecordStore.Product.RegistrationNo.Trim() = "") = (ResourceReader.ReadInt32(193808) <> 0))
+                rst = ((RecordStore.Defaults.RegNo.Trim() = "") = (ResourceReader.ReadInt32(193808) <> 0))
                 If rst Then
-                    lblRegNo.Text = StringTable2.GetString(303845) & RecordStore.Product.RegistrationNo & StringTable2.GetString(24774)
+                    lblRegNo.Text = StringTable2.GetString(303845) & RecordStore.Defaults.RegNo & StringTable2.GetString(24774)
                     lblRegNo.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(193812))
                 End If
             End If
 
             ' Tax Registration No
-            blnFound = RecordStore.Product.ShowTaxId
+            blnFound = RecordStore.Defaults.ShowGstNo
             If blnFound Then
-                lblGstNo.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
+                lblGstNo.Text = StringTable2.GetString(303845) & RecordStore.Defaults.GstNo & StringTable2.GetString(24774)
                 lblGstNo.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(193816))
             End If
 
             ' Print Date
-            blnFound = RecordStore.Product.ShowPrintDate
+            blnFound = RecordStore.Defaults.ShowPrintDate
             If blnFound Then
                 ' The print date needs both the company setting and the form's checkbox. The
                 ' receipt date below needs only the checkbox.
@@ -200,7 +200,7 @@ Partial Public Class arReceiptA403
         End If
 
         ' Company Name
-        lblCompanyName.Text = "" & RecordStore.Product.CompanyName
+        lblCompanyName.Text = "" & RecordStore.Defaults.CompanyName
 
         ' Title
         receiptType = ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
@@ -214,15 +214,15 @@ Partial Public Class arReceiptA403
         End If
 
         ' Note
-        txtNote.Text = "" & RecordStore.Product.ReceiptNote.Trim()
+        txtNote.Text = "" & RecordStore.Defaults.ReceiptNote.Trim()
 
         ' The alternative note is used only when its emptiness agrees with the configured flag.
         ' Otherwise the main receipt note is repeated in the sign-off area.
-        blnFound = ((RecordStore.Product.ReceiptNoteAlt = "") = (ResourceReader.ReadInt32(193840) <> 0))
+        blnFound = ((RecordStore.Defaults.ReceiptNoteAlt = "") = (ResourceReader.ReadInt32(193840) <> 0))
         If blnFound Then
-            txtSignNote.Text = "" & RecordStore.Product.ReceiptNoteAlt.Trim()
+            txtSignNote.Text = "" & RecordStore.Defaults.ReceiptNoteAlt.Trim()
         Else
-            txtSignNote.Text = "" & RecordStore.Product.ReceiptNote.Trim()
+            txtSignNote.Text = "" & RecordStore.Defaults.ReceiptNote.Trim()
         End If
 
         ' Receipt Reference

@@ -33,7 +33,7 @@ Partial Public Class arReceiptA403
         ' The setting is copied into an Integer field. Changing the invoice rounding setting after
         ' this point does not reach a report that already exists. A new report has to be created
         ' to pick up the new value.
-        _formatCode = Global.Support.ReportContext.ActiveDocument.Settings.SettingInvoice.gnRound
+        _formatCode = gdGlobal.Instance.SettingInvoice.gnRound
         '
         ' Required for DataDynamics ActiveReports Designer support
         '
