@@ -13,31 +13,31 @@ Partial Public Class arReceiptA404
         txtLineNo.Text = _detailRowIndex & Support.StringTable2.GetString(3425)
 
         With Support.ReportContext.ActiveDocument.InvoiceDetail
-            txtItemCode.Text = Trim(CStr(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197860)).Value))
-            txtItemDescription.Text = Trim(CStr(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197864)).Value))
-            txtQuantity.Text = Format(CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197868)).Value), Support.StringTable2.GetString(9062))
-            txtUnit.Text = Trim(CStr(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197872)).Value))
+            txtItemCode.Text = Trim(CStr(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197860)).Value))
+            txtItemDescription.Text = Trim(CStr(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197864)).Value))
+            txtQuantity.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197868)).Value), Support.StringTable2.GetString(9062))
+            txtUnit.Text = Trim(CStr(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197872)).Value))
 
-            If Trim(CStr(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197876)).Value)) <> "" Then
+            If Trim(CStr(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197876)).Value)) <> "" Then
                 ' The extra text is appended only when the first checked cell is non-blank and the
                 ' form's checkbox is ticked.
-                If .chkAppendNote.Checked Then
-                    txtItemDescription.Text = txtItemDescription.Text & Support.StringTable2.GetString(130359) & Trim(CStr(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197892)).Value))
+                If .ckbToPrintItDt.Checked Then
+                    txtItemDescription.Text = txtItemDescription.Text & Support.StringTable2.GetString(130359) & Trim(CStr(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197892)).Value))
                 End If
             End If
         End With
 
-        If Support.ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
+        If My.Forms.frmInvoiceDetail.chkPrintAmounts.Checked Then
             With Support.ReportContext.ActiveDocument.InvoiceDetail
-                txtPrice.Text = Format(CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197896)).Value), Support.StringTable2.GetString(9062))
-                If .chkShowTax.Checked Then
-                    txtTax.Text = Format(CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197900)).Value), Support.StringTable2.GetString(9062))
+                txtPrice.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197896)).Value), Support.StringTable2.GetString(9062))
+                If .chkUseTaxColumn.Checked Then
+                    txtTax.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197900)).Value), Support.StringTable2.GetString(9062))
                 Else
-                    txtTax.Text = CStr(CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197904)).Value) * CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197908)).Value) / Support.ResourceReader.ReadDouble(197912) * CDec(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197920)).Value))
+                    txtTax.Text = CStr(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197904)).Value) * CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197908)).Value) / Support.ResourceReader.ReadDouble(197912) * CDec(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197920)).Value))
                 End If
                 ' The tax text is parsed back here, so both tax branches must leave a numeric
                 ' string.
-                txtAmount.Text = Format(CDbl(._dataGridView.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197924)).Value) + CDbl(txtTax.Text), Support.StringTable2.GetString(9062))
+                txtAmount.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197924)).Value) + CDbl(txtTax.Text), Support.StringTable2.GetString(9062))
             End With
             ' Adds the formatted amount, so the total carries the same rounding as the printed
             ' line.
@@ -45,9 +45,9 @@ Partial Public Class arReceiptA404
         Else
             ' When amounts are not printed, nothing is added to the running total.
             With Support.ReportContext.ActiveDocument.InvoiceDetail
-                txtPrice.Text = .txtEmptyValue.Text
-                txtTax.Text = .txtEmptyValue.Text
-                txtAmount.Text = .txtEmptyValue.Text
+                txtPrice.Text = .lblHidden.Text
+                txtTax.Text = .lblHidden.Text
+                txtAmount.Text = .lblHidden.Text
             End With
         End If
 

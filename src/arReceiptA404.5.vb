@@ -33,38 +33,38 @@ Partial Public Class arReceiptA404
             FrmI = Nothing
         Else
             FI = ReportContext.ActiveDocument.InvoiceDetail
-            If FI._chkPrintMoney.Checked Then
+            If FI.chkShowAmounts.Checked Then
                 ' CDbl throws on empty or non-numeric text, so every amount box on the detail
                 ' screen must hold a number when amounts are shown.
-                Me.txtINV_TOTAL.Text = Format(CDbl(FI._grandTotalTextBox.Text), StringTable2.GetString(9062))
+                Me.txtINV_TOTAL.Text = Format(CDbl(FI.txtINV_TOTAL.Text), StringTable2.GetString(9062))
                 Me.txtAR_PAYMENT.Text = Format(CDbl(FI.txtAmountPaid.Text), StringTable2.GetString(9062))
-                Me.txtCUS_NAME.Text = StringTable2.GetString(295484) & FI._customerNameTextBox.Text & StringTable2.GetString(10647)
-                Me.txtINV_DISCOUNT.Text = Format(CDbl(FI._discountTextBox.Text), StringTable2.GetString(9062))
+                Me.txtCUS_NAME.Text = StringTable2.GetString(295484) & FI.txtCustomer.Text & StringTable2.GetString(10647)
+                Me.txtINV_DISCOUNT.Text = Format(CDbl(FI.txtINV_DISCOUNT.Text), StringTable2.GetString(9062))
                 Me.txtINV_CREDIT.Text = Format(CDbl(FI.txtCredit.Text), StringTable2.GetString(9062))
                 ' For this payment type the credit is subtracted as well. Total 100, paid 30,
                 ' discount 5, credit 10 gives 55 here and 65 in the other branch.
-                If FI._paymentTypeComboBox.SelectedIndex = ResourceReader.ReadInt32(197940) Then
+                If FI.cboPaymentType.SelectedIndex = ResourceReader.ReadInt32(197940) Then
                     ' Payment, discount and credit are read back from this report's own boxes
                     ' after formatting. The 9062 format must therefore produce text that CDbl can
                     ' parse again.
-                    Me.txtPaymentTotal_SUM.Text = Format(CDbl(FI._grandTotalTextBox.Text) - CDbl(Me.txtAR_PAYMENT.Text) - CDbl(Me.txtINV_DISCOUNT.Text) - CDbl(Me.txtINV_CREDIT.Text), StringTable2.GetString(9062))
+                    Me.txtPaymentTotal_SUM.Text = Format(CDbl(FI.txtINV_TOTAL.Text) - CDbl(Me.txtAR_PAYMENT.Text) - CDbl(Me.txtINV_DISCOUNT.Text) - CDbl(Me.txtINV_CREDIT.Text), StringTable2.GetString(9062))
                 Else
-                    Me.txtPaymentTotal_SUM.Text = Format(CDbl(FI._grandTotalTextBox.Text) - CDbl(Me.txtAR_PAYMENT.Text) - CDbl(Me.txtINV_DISCOUNT.Text), StringTable2.GetString(9062))
+                    Me.txtPaymentTotal_SUM.Text = Format(CDbl(FI.txtINV_TOTAL.Text) - CDbl(Me.txtAR_PAYMENT.Text) - CDbl(Me.txtINV_DISCOUNT.Text), StringTable2.GetString(9062))
                 End If
-                Me.txtCurrentDue.Text = Format(CDbl(FI.txtRemainPayment.Text), StringTable2.GetString(9062))
+                Me.txtCurrentDue.Text = Format(CDbl(FI.txtCurrentDue.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted current due, so any rounding done by the
                 ' format carries into the words.
-                Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(Me.txtCurrentDue.Text)))
+                Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(AmountInWords(CDbl(Me.txtCurrentDue.Text)))
             Else
                 ' With amounts hidden, each amount box shows the form's blank placeholder, but the
                 ' customer name is still printed.
-                Me.txtINV_TOTAL.Text = FI.txtEmptyValue.Text
-                Me.txtAR_PAYMENT.Text = FI.txtEmptyValue.Text
-                Me.txtCUS_NAME.Text = StringTable2.GetString(295484) & FI._customerNameTextBox.Text & StringTable2.GetString(10647)
-                Me.txtINV_DISCOUNT.Text = FI.txtEmptyValue.Text
-                Me.txtINV_CREDIT.Text = FI.txtEmptyValue.Text
-                Me.txtPaymentTotal_SUM.Text = FI.txtEmptyValue.Text
-                Me.txtCurrentDue.Text = FI.txtEmptyValue.Text
+                Me.txtINV_TOTAL.Text = FI.txtBlankAmount.Text
+                Me.txtAR_PAYMENT.Text = FI.txtBlankAmount.Text
+                Me.txtCUS_NAME.Text = StringTable2.GetString(295484) & FI.txtCustomer.Text & StringTable2.GetString(10647)
+                Me.txtINV_DISCOUNT.Text = FI.txtBlankAmount.Text
+                Me.txtINV_CREDIT.Text = FI.txtBlankAmount.Text
+                Me.txtPaymentTotal_SUM.Text = FI.txtBlankAmount.Text
+                Me.txtCurrentDue.Text = FI.txtBlankAmount.Text
                 Me.txtAmountInWords.Text = ""
             End If
 
@@ -76,7 +76,7 @@ Partial Public Class arReceiptA404
             End If
 
             '---Set Top Label
-            Select Case FI._printFormatComboBox.SelectedIndex
+            Select Case FI.cboFormType.SelectedIndex
                 ' Only form types 2 to 4 set the paid date and reference number. A type outside 0
                 ' to 4 leaves all of these controls as designed.
                 Case 0
@@ -94,8 +94,8 @@ Partial Public Class arReceiptA404
                     Me.txtReceiptCopyFor2.Visible = ResourceReader.ReadInt32(197980) <> 0
                     Me.txtReceiptCopyFor3.Visible = ResourceReader.ReadInt32(197984) <> 0
                     Me.txtReceiptCopyFor4.Visible = ResourceReader.ReadInt32(197988) <> 0
-                    Me.txtINV_PaidDate.Text = FI._datePaidPicker.Text
-                    Me.txtINV_REF_NUM.Text = FI._referenceDocTextBox.Text
+                    Me.txtINV_PaidDate.Text = FI.dtpPaidDate.Text
+                    Me.txtINV_REF_NUM.Text = FI.txtINV_REF_NUM.Text
                     Me.lblPaidDate.Visible = ResourceReader.ReadInt32(197992) <> 0
                     Me.lblRefNum.Visible = ResourceReader.ReadInt32(197996) <> 0
                 Case 3
@@ -103,8 +103,8 @@ Partial Public Class arReceiptA404
                     Me.txtReceiptCopyFor2.Visible = ResourceReader.ReadInt32(198004) <> 0
                     Me.txtReceiptCopyFor3.Visible = ResourceReader.ReadInt32(198008) <> 0
                     Me.txtReceiptCopyFor4.Visible = ResourceReader.ReadInt32(198012) <> 0
-                    Me.txtINV_PaidDate.Text = FI._datePaidPicker.Text
-                    Me.txtINV_REF_NUM.Text = FI._referenceDocTextBox.Text
+                    Me.txtINV_PaidDate.Text = FI.dtpPaidDate.Text
+                    Me.txtINV_REF_NUM.Text = FI.txtINV_REF_NUM.Text
                     Me.lblPaidDate.Visible = ResourceReader.ReadInt32(198016) <> 0
                     Me.lblRefNum.Visible = ResourceReader.ReadInt32(198020) <> 0
                 Case 4
@@ -112,8 +112,8 @@ Partial Public Class arReceiptA404
                     Me.txtReceiptCopyFor2.Visible = ResourceReader.ReadInt32(198028) <> 0
                     Me.txtReceiptCopyFor3.Visible = ResourceReader.ReadInt32(198032) <> 0
                     Me.txtReceiptCopyFor4.Visible = ResourceReader.ReadInt32(198036) <> 0
-                    Me.txtINV_PaidDate.Text = FI._datePaidPicker.Text
-                    Me.txtINV_REF_NUM.Text = FI._referenceDocTextBox.Text
+                    Me.txtINV_PaidDate.Text = FI.dtpPaidDate.Text
+                    Me.txtINV_REF_NUM.Text = FI.txtINV_REF_NUM.Text
                     Me.lblPaidDate.Visible = ResourceReader.ReadInt32(198040) <> 0
                     Me.lblRefNum.Visible = ResourceReader.ReadInt32(198044) <> 0
             End Select
@@ -135,8 +135,8 @@ Partial Public Class arReceiptA404
             End If
 
             If RecordStore.Product.ShowSignature Then
-                If File.Exists(DatabaseModule.MessageText & RecordStore.Product.SignatureFile) Then
-                    Me.picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SignatureFile)
+                If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile) Then
+                    Me.picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile)
                     Me.picSignature.Visible = ResourceReader.ReadInt32(198060) <> 0
                 Else
                     Me.picSignature.Visible = ResourceReader.ReadInt32(198064) <> 0
@@ -145,54 +145,54 @@ Partial Public Class arReceiptA404
                 Me.picSignature.Visible = ResourceReader.ReadInt32(198068) <> 0
             End If
 
-            If RecordStore.Product.ShowHeader1 Then
+            If RecordStore.Defaults.ShowHeader1 Then
                 ' Header 1 is skipped when its text is only blanks. Header 2 below is set whenever
                 ' its flag is on.
-                If Trim(RecordStore.Product.HeaderLine1) <> "" Then
-                    Me.lblHeader1.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderLine1 & StringTable2.GetString(24774)
+                If Trim(RecordStore.Defaults.Header1) <> "" Then
+                    Me.lblHeader1.Text = StringTable2.GetString(303845) & RecordStore.Defaults.Header1 & StringTable2.GetString(24774)
                     Me.lblHeader1.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198084))
                 End If
             End If
 
-            If RecordStore.Product.ShowHeader2 Then
-                Me.lblHeader2.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderLine2 & StringTable2.GetString(24774)
+            If RecordStore.Defaults.ShowHeader2 Then
+                Me.lblHeader2.Text = StringTable2.GetString(303845) & RecordStore.Defaults.Header2 & StringTable2.GetString(24774)
                 Me.lblHeader2.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198088))
             End If
 
             ' txtDateNow needs both the default setting and the form checkbox. TxtDateData below
             ' needs only the checkbox.
-            If RecordStore.Product.ShowDate Then
-                If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
-                    Me.txtDateNow.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+            If RecordStore.Defaults.ShowDate Then
+                If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
+                    Me.txtDateNow.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
                     Me.txtDateNow.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198092))
                 End If
             End If
 
-            If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
-                Me.TxtDateData.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+            If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
+                Me.TxtDateData.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
                 Me.TxtDateData.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198096))
             End If
             FI = Nothing
         End If
 
-        Me.txtTO.Text = "" & RecordStore.Product.ReceivedFrom
-        i = ReportContext.ActiveDocument.InvoiceDetail._paymentTypeComboBox.SelectedIndex
+        Me.txtTO.Text = "" & RecordStore.Defaults.ReceivedFrom
+        i = ReportContext.ActiveDocument.InvoiceDetail.cboPaymentType.SelectedIndex
         ' The title prefix depends on the payment type and is chosen even when no invoice number
         ' is present.
         If i = ResourceReader.ReadInt32(198100) Then
-            Me.txtReceiptTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.txtReceiptTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & StringTable2.GetString(10647)
         Else
-            Me.txtReceiptTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.txtReceiptTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & StringTable2.GetString(10647)
         End If
-        Me.txtNOTE.Text = "" & Trim(RecordStore.Product.FooterText)
+        Me.txtNOTE.Text = "" & Trim(RecordStore.Defaults.FooterNote)
         ' An empty second footer note falls back to the first, so both note areas may show the
         ' same text.
-        If RecordStore.Product.FooterNote2 <> "" Then
-            Me.txtBottomNote.Text = "" & Trim(RecordStore.Product.FooterNote2)
+        If RecordStore.Defaults.FooterNote2 <> "" Then
+            Me.txtBottomNote.Text = "" & Trim(RecordStore.Defaults.FooterNote2)
         Else
-            Me.txtBottomNote.Text = "" & Trim(RecordStore.Product.FooterText)
+            Me.txtBottomNote.Text = "" & Trim(RecordStore.Defaults.FooterNote)
         End If
-        Me.txtReceiptTitle2.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+        Me.txtReceiptTitle2.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail.txtReceiptNumber.Text & StringTable2.GetString(10647)
     End Sub
 
 End Class

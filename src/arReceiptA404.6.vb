@@ -13,15 +13,15 @@ Partial Public Class arReceiptA404
         Dim webText As String
         Dim parts As String()
         Dim detailForm As frmInvoiceDetail
-        ' _headerBillOneCheckBox is turned into 1 or 0 and compared with a stored number. The result picks
+        ' chkReceiptType is turned into 1 or 0 and compared with a stored number. The result picks
         ' one of the two title tables below.
-        Dim showBlock As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(198116))
+        Dim showBlock As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkReceiptType), 1, 0) = ResourceReader.ReadInt32(198116))
         If showBlock Then
             ' The case value is the document type minus a base read at run time. The two branches
             ' subtract different bases (198120 here, 198140 below), so the same case number need
             ' not match the same combo entry in both. Values outside 0 to 8 set nothing. Cases 3,
             ' 4, 6, 7 and 8 leave txtSubtitle untouched.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(198120)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(198120)
                 Case 0
                     TextSetter.Invoke(txtTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(txtSubtitle, StringTable2.GetString(324327))
@@ -60,9 +60,9 @@ Partial Public Class arReceiptA404
             End Select
         Else
             ' This branch never sets txtSubtitle. Cases 2, 3, 4, 6, 7 and 8 print whatever is
-            ' typed in the form's _headerBillOneTextBox, and only 0, 1 and 5 use fixed strings. Case 5
+            ' typed in the form's txtDocumentTitle, and only 0, 1 and 5 use fixed strings. Case 5
             ' uses a different string from case 5 in the branch above.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(198140)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(198140)
                 Case 0
                     TextSetter.Invoke(txtTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
@@ -70,58 +70,58 @@ Partial Public Class arReceiptA404
                     TextSetter.Invoke(txtTitle, StringTable2.GetString(61924))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
                 Case 2
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
                 Case 3
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326249))
                 Case 4
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
                 Case 5
                     TextSetter.Invoke(txtTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326111))
                 Case 6
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326249))
                 Case 7
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326249))
                 Case 8
-                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(txtTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocumentTitle)))
                     TextSetter.Invoke(txtCopyNote, StringTable2.GetString(326249))
             End Select
         End If
 
         ' When this test fails, lblNote is not touched.
-        showBlock = SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox), "", ResourceReader.ReadInt32(198144) <> 0) = ResourceReader.ReadInt32(198148)
+        showBlock = SlotHolder106.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark), "", ResourceReader.ReadInt32(198144) <> 0) = ResourceReader.ReadInt32(198148)
         If showBlock Then
             Holder009.Invoke(lblNote, ResourceReader.ReadInt32(198152) <> 0)
         End If
 
         ' In VB "=" binds tighter than "And", so this reads as (_reportSeed = value) And (content
         ' test). And does not short-circuit, so both operands always run. The test runs on the
-        ' SlotHolder070 form of _headerInvoiceTextBox, but the raw Holder045 text is what gets printed.
-        showBlock = _reportSeed = ResourceReader.ReadInt32(198156) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox)), "", ResourceReader.ReadInt32(198160) <> 0) = ResourceReader.ReadInt32(198164), 1, 0) = ResourceReader.ReadInt32(198168))
+        ' SlotHolder070 form of txtContent1, but the raw Holder045 text is what gets printed.
+        showBlock = _reportSeed = ResourceReader.ReadInt32(198156) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent1)), "", ResourceReader.ReadInt32(198160) <> 0) = ResourceReader.ReadInt32(198164), 1, 0) = ResourceReader.ReadInt32(198168))
         If showBlock Then
-            TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox))
+            TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent1))
         Else
-            ' This is tried only when the _headerInvoiceTextBox test fails. If this test also fails,
+            ' This is tried only when the txtContent1 test fails. If this test also fails,
             ' txtContent is not written.
-            showBlock = (If(_reportSeed = ResourceReader.ReadInt32(198172), 1, 0) = ResourceReader.ReadInt32(198176)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox)), "", ResourceReader.ReadInt32(198180) <> 0) = ResourceReader.ReadInt32(198184), 1, 0) = ResourceReader.ReadInt32(198188))
+            showBlock = (If(_reportSeed = ResourceReader.ReadInt32(198172), 1, 0) = ResourceReader.ReadInt32(198176)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent2)), "", ResourceReader.ReadInt32(198180) <> 0) = ResourceReader.ReadInt32(198184), 1, 0) = ResourceReader.ReadInt32(198188))
             If showBlock Then
-                TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox))
+                TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent2))
             End If
         End If
 
         ' The logo path joins DatabaseModule.MessageText with the product's LogoFileName. It is
-        ' built once for the test and again for the load. When this test passes and _showLogoCheckBox is
+        ' built once for the test and again for the load. When this test passes and chkShowLogo is
         ' ticked, the four InstanceHolder126 calls on the company text boxes are skipped; every
         ' other path makes them.
-        showBlock = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
+        showBlock = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim flag As Boolean
         If showBlock Then
-            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If flag Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(198192) <> 0)
@@ -163,7 +163,7 @@ Partial Public Class arReceiptA404
 
         ' The branch name is added to the company name only when the BranchName test passes.
         ' Otherwise the name alone goes through DayHolder with an empty prefix.
-        flag = (If(SlotHolder106.Execute(RecordStore.Product.Branch, "", ResourceReader.ReadInt32(198244) <> 0) = ResourceReader.ReadInt32(198248), 1, 0) = ResourceReader.ReadInt32(198252))
+        flag = (If(SlotHolder106.Execute(RecordStore.Product.BranchName, "", ResourceReader.ReadInt32(198244) <> 0) = ResourceReader.ReadInt32(198248), 1, 0) = ResourceReader.ReadInt32(198252))
         If flag Then
             Dim targetBox As DataDynamics.ActiveReports.TextBox = txtCompanyName
             ' The array length and every index are read at run time. Each index must be below the
@@ -172,7 +172,7 @@ Partial Public Class arReceiptA404
             parts(ResourceReader.ReadInt32(198260)) = ""
             parts(ResourceReader.ReadInt32(198264)) = SelfHolder042.Execute(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(198268)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(198272)) = RecordStore.Product.Branch
+            parts(ResourceReader.ReadInt32(198272)) = RecordStore.Product.BranchName
             parts(ResourceReader.ReadInt32(198276)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(targetBox, SharedHolder031.Execute(parts))
         Else
@@ -184,7 +184,7 @@ Partial Public Class arReceiptA404
         ' fax-only label is a different string from the fax label used when both values are
         ' present.
         contactText = String.Empty
-        flag = (If(RecordStore.Product.FormatoAlternativo, 1, 0) = ResourceReader.ReadInt32(198280))
+        flag = (If(RecordStore.Product.IsAlternateLayout, 1, 0) = ResourceReader.ReadInt32(198280))
         If flag Then
             showBlock = (If(SlotHolder106.Execute(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(198284) <> 0) = ResourceReader.ReadInt32(198288), 1, 0) = ResourceReader.ReadInt32(198292)) And (If(SlotHolder106.Execute(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(198296) <> 0) = ResourceReader.ReadInt32(198300), 1, 0) = ResourceReader.ReadInt32(198304))
             If showBlock Then
@@ -242,9 +242,9 @@ Partial Public Class arReceiptA404
         ' AddressLine raw, with 69591 and then 69588 twice. The alternate layout otherwise wraps
         ' it and uses 69574, 69581 and 69588. The standard layout uses it raw with 69588 three
         ' times.
-        flag = (If(RecordStore.Product.FormatoAlternativo, 1, 0) = ResourceReader.ReadInt32(198476))
+        flag = (If(RecordStore.Product.IsAlternateLayout, 1, 0) = ResourceReader.ReadInt32(198476))
         If flag Then
-            showBlock = SlotHolder106.Execute(SelfHolder042.Execute(RecordStore.Product.Area), StringTable2.GetString(109006), ResourceReader.ReadInt32(198480) <> 0) = ResourceReader.ReadInt32(198484)
+            showBlock = SlotHolder106.Execute(SelfHolder042.Execute(RecordStore.Product.District), StringTable2.GetString(109006), ResourceReader.ReadInt32(198480) <> 0) = ResourceReader.ReadInt32(198484)
             If showBlock Then
                 Dim targetBox As DataDynamics.ActiveReports.TextBox = txtAddress
                 ' Eleven slots are filled here, so the length read for this array must cover all
@@ -252,13 +252,13 @@ Partial Public Class arReceiptA404
                 ' empty.
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(198488))
                 parts(ResourceReader.ReadInt32(198492)) = ""
-                parts(ResourceReader.ReadInt32(198496)) = RecordStore.Product.Address
+                parts(ResourceReader.ReadInt32(198496)) = RecordStore.Product.AddressLine
                 parts(ResourceReader.ReadInt32(198500)) = StringTable2.GetString(69591)
                 parts(ResourceReader.ReadInt32(198504)) = SelfHolder042.Execute(RecordStore.Product.Ward)
                 parts(ResourceReader.ReadInt32(198508)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(198512)) = SelfHolder042.Execute(RecordStore.Product.Area)
+                parts(ResourceReader.ReadInt32(198512)) = SelfHolder042.Execute(RecordStore.Product.District)
                 parts(ResourceReader.ReadInt32(198516)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(198520)) = SelfHolder042.Execute(RecordStore.Product.Provincia)
+                parts(ResourceReader.ReadInt32(198520)) = SelfHolder042.Execute(RecordStore.Product.Province)
                 parts(ResourceReader.ReadInt32(198524)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(198528)) = contactText
                 ProtectedSelfHolder040.Invoke(targetBox, SharedHolder031.Execute(parts))
@@ -266,13 +266,13 @@ Partial Public Class arReceiptA404
                 Dim targetBox As DataDynamics.ActiveReports.TextBox = txtAddress
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(198532))
                 parts(ResourceReader.ReadInt32(198536)) = ""
-                parts(ResourceReader.ReadInt32(198540)) = SelfHolder042.Execute(RecordStore.Product.Address)
+                parts(ResourceReader.ReadInt32(198540)) = SelfHolder042.Execute(RecordStore.Product.AddressLine)
                 parts(ResourceReader.ReadInt32(198544)) = StringTable2.GetString(69574)
                 parts(ResourceReader.ReadInt32(198548)) = SelfHolder042.Execute(RecordStore.Product.Ward)
                 parts(ResourceReader.ReadInt32(198552)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(198556)) = SelfHolder042.Execute(RecordStore.Product.Area)
+                parts(ResourceReader.ReadInt32(198556)) = SelfHolder042.Execute(RecordStore.Product.District)
                 parts(ResourceReader.ReadInt32(198560)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(198564)) = SelfHolder042.Execute(RecordStore.Product.Provincia)
+                parts(ResourceReader.ReadInt32(198564)) = SelfHolder042.Execute(RecordStore.Product.Province)
                 parts(ResourceReader.ReadInt32(198568)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(198572)) = contactText
                 ProtectedSelfHolder040.Invoke(targetBox, SharedHolder031.Execute(parts))
@@ -281,13 +281,13 @@ Partial Public Class arReceiptA404
             Dim targetBox As DataDynamics.ActiveReports.TextBox = txtAddress
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(198576))
             parts(ResourceReader.ReadInt32(198580)) = ""
-            parts(ResourceReader.ReadInt32(198584)) = RecordStore.Product.Address
+            parts(ResourceReader.ReadInt32(198584)) = RecordStore.Product.AddressLine
             parts(ResourceReader.ReadInt32(198588)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(198592)) = SelfHolder042.Execute(RecordStore.Product.Ward)
             parts(ResourceReader.ReadInt32(198596)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(198600)) = SelfHolder042.Execute(RecordStore.Product.Area)
+            parts(ResourceReader.ReadInt32(198600)) = SelfHolder042.Execute(RecordStore.Product.District)
             parts(ResourceReader.ReadInt32(198604)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(198608)) = SelfHolder042.Execute(RecordStore.Product.Provincia)
+            parts(ResourceReader.ReadInt32(198608)) = SelfHolder042.Execute(RecordStore.Product.Province)
             parts(ResourceReader.ReadInt32(198612)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(198616)) = contactText
             ProtectedSelfHolder040.Invoke(targetBox, SharedHolder031.Execute(parts))
@@ -299,44 +299,44 @@ Partial Public Class arReceiptA404
         If flag Then
             ProtectedSelfHolder040.Invoke(txtAddress, InstanceHolder095.Execute(TextConverter.Invoke(txtAddress), StringTable2.GetString(130359), webText))
         End If
-        ProtectedSelfHolder040.Invoke(txtTaxCode, DayHolder.Execute("", RecordStore.Product.TaxNumber))
+        ProtectedSelfHolder040.Invoke(txtTaxCode, DayHolder.Execute("", RecordStore.Product.TaxCode))
 
         ' From here on, fields are read through this captured reference instead of
         ' ReportContext.ActiveDocument.InvoiceDetail.
         detailForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm._invoiceIdTextBox)))
-        ' The barcode receives the receipt number whether or not _printBarcodeCheckBox is ticked; only its
+        ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtReceiptNumber)))
+        ' The barcode receives the receipt number whether or not chkBarcode is ticked; only its
         ' visibility depends on that box.
-        ClosingHolder.Invoke(bcReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm._invoiceIdTextBox)))
-        ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Execute(Holder045.Invoke(detailForm._remarkTextBox)))
+        ClosingHolder.Invoke(bcReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtReceiptNumber)))
+        ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtRemark)))
         ' When this test fails, txtCustomerCode is set to an empty string rather than left as it
         ' was.
-        flag = SlotHolder078.Execute(PloverHolder.Invoke(detailForm._customerIdTextBox), ResourceReader.ReadInt32(198644), ResourceReader.ReadInt32(198648) <> 0)
+        flag = SlotHolder078.Execute(PloverHolder.Invoke(detailForm.txtCustomerCode), ResourceReader.ReadInt32(198644), ResourceReader.ReadInt32(198648) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Invoke(txtCustomerCode, SelfHolder042.Execute(Holder045.Invoke(detailForm._customerIdTextBox)))
+            ProtectedSelfHolder040.Invoke(txtCustomerCode, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtCustomerCode)))
         Else
             ProtectedSelfHolder040.Invoke(txtCustomerCode, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm._customerNameTextBox))))
+        ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm.txtCustomerName))))
         ProtectedSelfHolder040.Invoke(txtCustomerAddress, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm._customerAddressTextBox))))
-        ProtectedSelfHolder040.Invoke(txtPhone, DayHolder.Execute("", Holder045.Invoke(detailForm._telephoneTextBox)))
+        ProtectedSelfHolder040.Invoke(txtPhone, DayHolder.Execute("", Holder045.Invoke(detailForm.txtPhone)))
         ' This test reads txtCustomerName. When it fails, txtDeliveryAddress is not written at
         ' all.
-        flag = SlotHolder078.Execute(PloverHolder.Invoke(detailForm._customerNameTextBox), ResourceReader.ReadInt32(198652), ResourceReader.ReadInt32(198656) <> 0)
+        flag = SlotHolder078.Execute(PloverHolder.Invoke(detailForm.txtCustomerName), ResourceReader.ReadInt32(198652), ResourceReader.ReadInt32(198656) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm._addressTextBox))
+            ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm.txtAddress))
         End If
         ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Execute("", Holder045.Invoke(detailForm._grandTotalTextBox)))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Execute("", Holder045.Invoke(detailForm.txtAmountInWords)))
         ' The issue date passes through three conversions before formatting, while the due date is
         ' formatted straight from its picker. Each uses its own format code read at run time.
-        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(detailForm._dateInvoicePicker)))), ResourceReader.ReadInt32(198660))))
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(detailForm._dateDuePicker), ResourceReader.ReadInt32(198664))))
-        ProtectedSelfHolder040.Invoke(txtCashier, DayHolder.Execute("", Holder045.Invoke(detailForm._employeeNameTextBox)))
+        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(detailForm.dtpIssueDate)))), ResourceReader.ReadInt32(198660))))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(detailForm.dtpDueDate), ResourceReader.ReadInt32(198664))))
+        ProtectedSelfHolder040.Invoke(txtCashier, DayHolder.Execute("", Holder045.Invoke(detailForm.txtCashier)))
 
         ' Both branches write the visibility flag, so the control's state never carries over from
         ' before this call.
-        flag = BoolConverter.Invoke(detailForm._printBarcodeCheckBox)
+        flag = BoolConverter.Invoke(detailForm.chkBarcode)
         If flag Then
             Holder009.Invoke(bcReceiptNumber, ResourceReader.ReadInt32(198668) <> 0)
         Else
@@ -345,7 +345,7 @@ Partial Public Class arReceiptA404
 
         ' The value box and its label get separate flags, and both are written in either branch,
         ' so the pair always changes together.
-        flag = BoolConverter.Invoke(detailForm._dateInvoiceCheckBox)
+        flag = BoolConverter.Invoke(detailForm.chkIssueDate)
         If flag Then
             Holder009.Invoke(txtIssueDate, ResourceReader.ReadInt32(198676) <> 0)
             Holder009.Invoke(lblIssueDate, ResourceReader.ReadInt32(198680) <> 0)
@@ -354,7 +354,7 @@ Partial Public Class arReceiptA404
             Holder009.Invoke(lblIssueDate, ResourceReader.ReadInt32(198688) <> 0)
         End If
 
-        flag = BoolConverter.Invoke(detailForm._dateDueCheckBox)
+        flag = BoolConverter.Invoke(detailForm.chkDueDate)
         If flag Then
             Holder009.Invoke(txtDueDate, ResourceReader.ReadInt32(198692) <> 0)
             Holder009.Invoke(lblDueDate, ResourceReader.ReadInt32(198696) <> 0)
