@@ -16,9 +16,9 @@ Partial Public Class arReceiptA405
         ' branch subtracts its own read offset from the combo value, so the same selection can
         ' land on different cases in the two branches. A result outside 0 to 8 matches no case and
         ' leaves the title and subtitle unchanged.
-        Dim blnCondition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox), 1, 0) = ResourceReader.ReadInt32(201220))
+        Dim blnCondition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkOfficialReceipt), 1, 0) = ResourceReader.ReadInt32(201220))
         If blnCondition Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(201224)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(201224)
                 Case 0
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
@@ -49,9 +49,9 @@ Partial Public Class arReceiptA405
             End Select
         Else
             ' Cases 0, 1, 2 and 5 use the same title keys as the official branch. Cases 3, 4, 6, 7
-            ' and 8 take the title from the form's _headerBillOneTextBox instead. The subtitle key per
+            ' and 8 take the title from the form's txtReceiptCaption instead. The subtitle key per
             ' case follows the official branch.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(201228)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboReceiptType) - ResourceReader.ReadInt32(201228)
                 Case 0
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325544))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
@@ -62,55 +62,55 @@ Partial Public Class arReceiptA405
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325644))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 3
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 4
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 5
                     TextSetter.Invoke(Me.txtReceiptTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(295313))
                 Case 6
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 7
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(Me.txtReceiptTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtReceiptCaption)))
                     TextSetter.Invoke(Me.txtReceiptSubtitle, StringTable2.GetString(303761))
             End Select
         End If
         ' lblAddressNote is touched only when this condition holds. Otherwise it keeps whatever
         ' state it already had.
-        blnCondition = (SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._addressTextBox), "", ResourceReader.ReadInt32(201232) <> 0) = ResourceReader.ReadInt32(201236))
+        blnCondition = (SlotHolder106.Call(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtAddress), "", ResourceReader.ReadInt32(201232) <> 0) = ResourceReader.ReadInt32(201236))
         If blnCondition Then
             Holder009.Invoke(Me.lblAddressNote, ResourceReader.ReadInt32(201240) <> 0)
         End If
         ' The order number is tried first. The quotation number is checked only when the
         ' order-number condition fails, so an order number always wins when both qualify. If
         ' neither qualifies, txtOrderReference is left as it was.
-        blnCondition = (_reportCode = ResourceReader.ReadInt32(201244)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber)), "", ResourceReader.ReadInt32(201248) <> 0) = ResourceReader.ReadInt32(201252), 1, 0) = ResourceReader.ReadInt32(201256))
+        blnCondition = (_reportCode = ResourceReader.ReadInt32(201244)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNo)), "", ResourceReader.ReadInt32(201248) <> 0) = ResourceReader.ReadInt32(201252), 1, 0) = ResourceReader.ReadInt32(201256))
         If blnCondition Then
-            TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPONumber))
+            TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNo))
         Else
-            blnCondition = (If(_reportCode = ResourceReader.ReadInt32(201260), 1, 0) = ResourceReader.ReadInt32(201264)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtQuotationNo)), "", ResourceReader.ReadInt32(201268) <> 0) = ResourceReader.ReadInt32(201272), 1, 0) = ResourceReader.ReadInt32(201276))
+            blnCondition = (If(_reportCode = ResourceReader.ReadInt32(201260), 1, 0) = ResourceReader.ReadInt32(201264)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtQuotationNo)), "", ResourceReader.ReadInt32(201268) <> 0) = ResourceReader.ReadInt32(201272), 1, 0) = ResourceReader.ReadInt32(201276))
             If blnCondition Then
-                TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtQuotationNo))
+                TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtQuotationNo))
             End If
         End If
         ' The product's logo file name, joined with DatabaseModule.MessageText, is tested first.
-        ' _showLogoCheckBox is consulted only when that test passes. When it fails, or the box is
+        ' chkPrintLogo is consulted only when that test passes. When it fails, or the box is
         ' unchecked, the picture falls back to the image at key 295691 and then to
         ' LogoImageHolder.LogoImage.
-        blnCondition = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
+        blnCondition = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFileName))
         Dim blnResult As Boolean
         If blnCondition Then
-            blnResult = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            blnResult = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkPrintLogo)
             If blnResult Then
                 ' The image is loaded from the same joined path that was tested just above. Only
                 ' this path calls AssetHolder2; the two fallbacks call RouteHolder instead.
-                InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
+                InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(201280) <> 0)
                 AssetHolder2.Invoke(Me.picLogo)
             Else
@@ -150,7 +150,7 @@ Partial Public Class arReceiptA405
         End If
         ' txtCompanyName is built either from a parts array that includes BranchName, or from
         ' CompanyName alone, depending on this BranchName comparison.
-        blnResult = (If(SlotHolder106.Call(RecordStore.Product.Branch, "", ResourceReader.ReadInt32(201332) <> 0) = ResourceReader.ReadInt32(201336), 1, 0) = ResourceReader.ReadInt32(201340))
+        blnResult = (If(SlotHolder106.Call(RecordStore.Product.BranchName, "", ResourceReader.ReadInt32(201332) <> 0) = ResourceReader.ReadInt32(201336), 1, 0) = ResourceReader.ReadInt32(201340))
         If blnResult Then
             ' The array length and every index come from read values. An index at or beyond the
             ' length throws IndexOutOfRangeException, and any slot not written stays Nothing when
@@ -159,7 +159,7 @@ Partial Public Class arReceiptA405
             parts(ResourceReader.ReadInt32(201348)) = ""
             parts(ResourceReader.ReadInt32(201352)) = SelfHolder042.Call(RecordStore.Product.CompanyName)
             parts(ResourceReader.ReadInt32(201356)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(201360)) = RecordStore.Product.Branch
+            parts(ResourceReader.ReadInt32(201360)) = RecordStore.Product.BranchName
             parts(ResourceReader.ReadInt32(201364)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Invoke(Me.txtCompanyName, SharedHolder031.Call(parts))
         Else
@@ -168,7 +168,7 @@ Partial Public Class arReceiptA405
         strPhoneFax = String.Empty
         ' SingleLineAddress is tested again at the address block and at the tax-number line. Each
         ' test picks the label and separator keys for that layout, so all three must agree.
-        blnResult = (If(RecordStore.Product.Address, 1, 0) = ResourceReader.ReadInt32(201368))
+        blnResult = (If(RecordStore.Product.SingleLineAddress, 1, 0) = ResourceReader.ReadInt32(201368))
         If blnResult Then
             ' There are four outcomes: both phone and fax, phone only, fax only, or neither. When
             ' neither matches, strPhoneFax stays String.Empty and the address block still gets an
@@ -222,7 +222,7 @@ Partial Public Class arReceiptA405
                 End If
             End If
         End If
-        blnResult = (If(RecordStore.Product.Address, 1, 0) = ResourceReader.ReadInt32(201564))
+        blnResult = (If(RecordStore.Product.SingleLineAddress, 1, 0) = ResourceReader.ReadInt32(201564))
         If blnResult Then
             ' Within the single-line layout, the City comparison picks between two separator sets.
             ' Street is passed raw in one array and through SelfHolder042 in the other.
@@ -232,11 +232,11 @@ Partial Public Class arReceiptA405
                 parts(ResourceReader.ReadInt32(201580)) = ""
                 parts(ResourceReader.ReadInt32(201584)) = RecordStore.Product.Street
                 parts(ResourceReader.ReadInt32(201588)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(201592)) = SelfHolder042.Call(RecordStore.Product.Area)
+                parts(ResourceReader.ReadInt32(201592)) = SelfHolder042.Call(RecordStore.Product.District)
                 parts(ResourceReader.ReadInt32(201596)) = StringTable2.GetString(69588)
                 parts(ResourceReader.ReadInt32(201600)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(201604)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(201608)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+                parts(ResourceReader.ReadInt32(201608)) = SelfHolder042.Call(RecordStore.Product.Province)
                 parts(ResourceReader.ReadInt32(201612)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(201616)) = strPhoneFax
                 ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, SharedHolder031.Call(parts))
@@ -245,11 +245,11 @@ Partial Public Class arReceiptA405
                 parts(ResourceReader.ReadInt32(201624)) = ""
                 parts(ResourceReader.ReadInt32(201628)) = SelfHolder042.Call(RecordStore.Product.Street)
                 parts(ResourceReader.ReadInt32(201632)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(201636)) = SelfHolder042.Call(RecordStore.Product.Area)
+                parts(ResourceReader.ReadInt32(201636)) = SelfHolder042.Call(RecordStore.Product.District)
                 parts(ResourceReader.ReadInt32(201640)) = StringTable2.GetString(69581)
                 parts(ResourceReader.ReadInt32(201644)) = SelfHolder042.Call(RecordStore.Product.City)
                 parts(ResourceReader.ReadInt32(201648)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(201652)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+                parts(ResourceReader.ReadInt32(201652)) = SelfHolder042.Call(RecordStore.Product.Province)
                 parts(ResourceReader.ReadInt32(201656)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(201660)) = strPhoneFax
                 ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, SharedHolder031.Call(parts))
@@ -259,11 +259,11 @@ Partial Public Class arReceiptA405
             parts(ResourceReader.ReadInt32(201668)) = ""
             parts(ResourceReader.ReadInt32(201672)) = RecordStore.Product.Street
             parts(ResourceReader.ReadInt32(201676)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(201680)) = SelfHolder042.Call(RecordStore.Product.Area)
+            parts(ResourceReader.ReadInt32(201680)) = SelfHolder042.Call(RecordStore.Product.District)
             parts(ResourceReader.ReadInt32(201684)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(201688)) = SelfHolder042.Call(RecordStore.Product.City)
             parts(ResourceReader.ReadInt32(201692)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(201696)) = SelfHolder042.Call(RecordStore.Product.Provincia)
+            parts(ResourceReader.ReadInt32(201696)) = SelfHolder042.Call(RecordStore.Product.Province)
             parts(ResourceReader.ReadInt32(201700)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(201704)) = strPhoneFax
             ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, SharedHolder031.Call(parts))
@@ -281,7 +281,7 @@ Partial Public Class arReceiptA405
         ' both appends read its text back through TextConverter. If this line moves after them,
         ' the address block gets the old or empty tax number.
         ProtectedSelfHolder040.Invoke(Me.txtTaxNumber, DayHolder.Call("", RecordStore.Product.TaxNumber))
-        blnResult = (If(RecordStore.Product.Address, 1, 0) = ResourceReader.ReadInt32(201732))
+        blnResult = (If(RecordStore.Product.SingleLineAddress, 1, 0) = ResourceReader.ReadInt32(201732))
         If blnResult Then
             ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, InstanceHolder095.Call(TextConverter.Invoke(Me.txtAddressBlock), StringTable2.GetString(326298), SlotHolder070.Invoke(TextConverter.Invoke(Me.txtTaxNumber))))
         Else
@@ -289,33 +289,33 @@ Partial Public Class arReceiptA405
         End If
         ' The form reference is cached once so the customer, invoice and date fields below all
         ' read from the same instance.
-        frmMaster = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frmMaster._customerNameTextBox)))
+        frmMaster = ReportContext.ActiveDocument.frmInvoiceDetail
+        ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtCustomerName)))
         ' The delivery name always receives the customer name. Whether it appears is decided later
         ' by chkPrintDeliveryName.
-        ClosingHolder.Invoke(Me.txtDeliveryName, SelfHolder042.Call(Holder045.Invoke(frmMaster._customerNameTextBox)))
-        ProtectedSelfHolder040.Invoke(Me.txtCustomerAddress, SelfHolder042.Call(Holder045.Invoke(frmMaster._addressTextBox)))
+        ClosingHolder.Invoke(Me.txtDeliveryName, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtCustomerName)))
+        ProtectedSelfHolder040.Invoke(Me.txtCustomerAddress, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtAddress)))
         ' In the else branch, txtContact is set to an empty string instead of being left alone.
         ' This way a value from an earlier run does not carry over when the check on the contact
         ' person fails.
-        blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster.txtAttention), ResourceReader.ReadInt32(201736), ResourceReader.ReadInt32(201740) <> 0)
+        blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster.txtContactPerson), ResourceReader.ReadInt32(201736), ResourceReader.ReadInt32(201740) <> 0)
         If blnResult Then
-            ProtectedSelfHolder040.Invoke(Me.txtContact, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtAttention)))
+            ProtectedSelfHolder040.Invoke(Me.txtContact, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtContactPerson)))
         Else
             ProtectedSelfHolder040.Invoke(Me.txtContact, "")
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtInvoiceNo, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frmMaster._invoiceIdTextBox))))
+        ProtectedSelfHolder040.Invoke(Me.txtInvoiceNo, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frmMaster.txtInvoiceNo))))
         ProtectedSelfHolder040.Invoke(Me.txtPONumber, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(frmMaster.txtPONumber))))
-        ProtectedSelfHolder040.Invoke(Me.txtTerms, DayHolder.Call("", Holder045.Invoke(frmMaster._conditionTextBox)))
-        blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster._invoiceIdTextBox), ResourceReader.ReadInt32(201744), ResourceReader.ReadInt32(201748) <> 0)
+        ProtectedSelfHolder040.Invoke(Me.txtTerms, DayHolder.Call("", Holder045.Invoke(frmMaster.cboTerms)))
+        blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster.txtInvoiceNo), ResourceReader.ReadInt32(201744), ResourceReader.ReadInt32(201748) <> 0)
         If blnResult Then
-            ProtectedSelfHolder040.Invoke(Me.txtSalesman, Holder045.Invoke(frmMaster._addressTextBox))
+            ProtectedSelfHolder040.Invoke(Me.txtSalesman, Holder045.Invoke(frmMaster.txtAddressBlock))
         End If
-        ProtectedSelfHolder040.Invoke(Me.txtShipTo, DayHolder.Call("", Holder045.Invoke(frmMaster._customerAddressTextBox)))
-        ProtectedSelfHolder040.Invoke(Me.txtRemarks, DayHolder.Call("", Holder045.Invoke(frmMaster._remarkTextBox)))
-        ProtectedSelfHolder040.Invoke(Me.txtInvoiceDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frmMaster._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(201752), DateFormat))))
-        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frmMaster._dateDuePicker), CType(ResourceReader.ReadInt32(201756), DateFormat))))
-        ProtectedSelfHolder040.Invoke(Me.txtReferenceNo, DayHolder.Call("", Holder045.Invoke(frmMaster._referenceDocTextBox)))
+        ProtectedSelfHolder040.Invoke(Me.txtShipTo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtShipToAddress)))
+        ProtectedSelfHolder040.Invoke(Me.txtRemarks, DayHolder.Call("", Holder045.Invoke(frmMaster.txtRemarksEntry)))
+        ProtectedSelfHolder040.Invoke(Me.txtInvoiceDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frmMaster.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(201752), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frmMaster.dtpDueDate), CType(ResourceReader.ReadInt32(201756), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtReferenceNo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtReferenceNo)))
         ' Each print option sets the value box together with its label, so the two always change
         ' in step. Delivery name has no label of its own here.
         blnResult = BoolConverter.Invoke(frmMaster.chkPrintDeliveryName)
@@ -324,7 +324,7 @@ Partial Public Class arReceiptA405
         Else
             Holder009.Invoke(Me.txtDeliveryName, ResourceReader.ReadInt32(201764) <> 0)
         End If
-        blnResult = BoolConverter.Invoke(frmMaster._dateInvoiceCheckBox)
+        blnResult = BoolConverter.Invoke(frmMaster.chkPrintInvoiceDate)
         If blnResult Then
             Holder009.Invoke(Me.txtInvoiceDate, ResourceReader.ReadInt32(201768) <> 0)
             Holder009.Invoke(Me.lblInvoiceDate, ResourceReader.ReadInt32(201772) <> 0)
@@ -332,7 +332,7 @@ Partial Public Class arReceiptA405
             Holder009.Invoke(Me.txtInvoiceDate, ResourceReader.ReadInt32(201776) <> 0)
             Holder009.Invoke(Me.lblInvoiceDate, ResourceReader.ReadInt32(201780) <> 0)
         End If
-        blnResult = BoolConverter.Invoke(frmMaster._dateDueCheckBox)
+        blnResult = BoolConverter.Invoke(frmMaster.chkPrintDueDate)
         If blnResult Then
             Holder009.Invoke(Me.txtDueDate, ResourceReader.ReadInt32(201784) <> 0)
             Holder009.Invoke(Me.lblDueDate, ResourceReader.ReadInt32(201788) <> 0)
