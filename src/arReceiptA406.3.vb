@@ -17,7 +17,7 @@ Partial Public Class arReceiptA406
 
         Me.PageSettings.Orientation = PageOrientation.Portrait
         ' Any value other than 0, 1 or 2 leaves the paper kind at its existing setting.
-        Select Case Global.Support.ReportContext.ActiveDocument.Settings.PaperKind
+        Select Case TestAutDBClass.Use.PaperKind
             Case 0
                 Me.PageSettings.PaperKind = Drawing.Printing.PaperKind.A4
             Case 1
@@ -62,7 +62,7 @@ Partial Public Class arReceiptA406
         Me.Textbox228.Text = ""
         Me.Textbox10.Text = ""
         ' This is the only box given a value here: the business address from the settings.
-        Me.Textbox11.Text = Global.Support.ReportContext.ActiveDocument.Settings.ADRESS
+        Me.Textbox11.Text = FromRS.Use.ADRESS
     End Sub
 
 

@@ -28,41 +28,41 @@ Partial Public Class arReceiptA406
             End With
         Else
             With ReportContext.ActiveDocument.InvoiceDetail
-                If ._chkShowDetail.Checked Then
+                If .chkBillDetails.Checked Then
                     ' CDbl throws on empty or non-numeric text, so the form's amount boxes must
                     ' hold numbers when bill details are ticked.
-                    Me.txtBillAmount.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
-                    Me.txtPaidBefore.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
-                    Me.lblBillNo.Text = StringTable2.GetString(295484) & ._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                    Me.txtBillAmount.Text = Format(CDbl(.txtBillAmount.Text), StringTable2.GetString(9062))
+                    Me.txtPaidBefore.Text = Format(CDbl(.txtPreviousPaid.Text), StringTable2.GetString(9062))
+                    Me.lblBillNo.Text = StringTable2.GetString(295484) & .txtBillNumber.Text & StringTable2.GetString(10647)
                     Me.txtAdjustment.Text = Format(CDbl(.txtAdjustment.Text), StringTable2.GetString(9062))
                     Me.txtReturnAmount.Text = Format(CDbl(.txtReturns.Text), StringTable2.GetString(9062))
                     ' Returns reduce the balance only for this receipt type. For example, bill
                     ' 1000, paid 300, adjustment 50 and returns 100 give 550 here and 650
                     ' otherwise.
-                    If .cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(204620) Then
+                    If .cboReceiptType.SelectedIndex = ResourceReader.ReadInt32(204620) Then
                         ' This reads back the receipt's own formatted fields, so the assignments
                         ' above must run first.
-                        Me.txtBalance.Text = Format(CDbl(._grandTotalTextBox.Text) - CDbl(Me.txtPaidBefore.Text) - CDbl(Me.txtAdjustment.Text) - CDbl(Me.txtReturnAmount.Text), StringTable2.GetString(9062))
+                        Me.txtBalance.Text = Format(CDbl(.txtBillAmount.Text) - CDbl(Me.txtPaidBefore.Text) - CDbl(Me.txtAdjustment.Text) - CDbl(Me.txtReturnAmount.Text), StringTable2.GetString(9062))
                     Else
-                        Me.txtBalance.Text = Format(CDbl(._grandTotalTextBox.Text) - CDbl(Me.txtPaidBefore.Text) - CDbl(Me.txtAdjustment.Text), StringTable2.GetString(9062))
+                        Me.txtBalance.Text = Format(CDbl(.txtBillAmount.Text) - CDbl(Me.txtPaidBefore.Text) - CDbl(Me.txtAdjustment.Text), StringTable2.GetString(9062))
                     End If
-                    Me.txtReceivedAmount.Text = Format(CDbl(.txtAmountPaid.Text), StringTable2.GetString(9062))
+                    Me.txtReceivedAmount.Text = Format(CDbl(.txtReceivedAmount.Text), StringTable2.GetString(9062))
                     ' The amount in words is built from the formatted received amount, so it must
                     ' follow the line above.
                     Me.txtAmountText.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(Me.txtReceivedAmount.Text)))
                 Else
                     ' Without bill details, each amount shows the form's placeholder text, but the
                     ' bill number label is still filled.
-                    Me.txtBillAmount.Text = .txtEmptyValue.Text
-                    Me.txtPaidBefore.Text = .txtEmptyValue.Text
-                    Me.lblBillNo.Text = StringTable2.GetString(295484) & ._invoiceIdTextBox.Text & StringTable2.GetString(10647)
-                    Me.txtAdjustment.Text = .txtEmptyValue.Text
-                    Me.txtReturnAmount.Text = .txtEmptyValue.Text
-                    Me.txtBalance.Text = .txtEmptyValue.Text
-                    Me.txtReceivedAmount.Text = .txtEmptyValue.Text
+                    Me.txtBillAmount.Text = .txtBlank.Text
+                    Me.txtPaidBefore.Text = .txtBlank.Text
+                    Me.lblBillNo.Text = StringTable2.GetString(295484) & .txtBillNumber.Text & StringTable2.GetString(10647)
+                    Me.txtAdjustment.Text = .txtBlank.Text
+                    Me.txtReturnAmount.Text = .txtBlank.Text
+                    Me.txtBalance.Text = .txtBlank.Text
+                    Me.txtReceivedAmount.Text = .txtBlank.Text
                     Me.txtAmountText.Text = ""
                 End If
-                If ._printRemarkCheckBox.Checked Then
+                If .chkRemarks.Checked Then
                     ' Prefixing "" makes a Nothing remark come out as an empty string.
                     Me.txtRemarks.Text = "" & Trim(Replace(._remarkTextBox.Text, StringTable2.GetString(232), ""))
                 Else
@@ -105,22 +105,22 @@ Partial Public Class arReceiptA406
                 If RecordStore.Product.ShowDate Then
                     ' The date prints only when both the product setting and the form's checkbox
                     ' are on.
-                    If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
-                        Me.lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateInvoicePicker.Value, StringTable2.GetString(22572))
+                    If My.Forms.frmInvoiceDetail.chkDate.Checked Then
+                        Me.lblDate.Text = Format(My.Forms.frmInvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
                         Me.lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(204668))
                     End If
                 End If
             End With
         End If
         Me.lblTitle.Text = "" & RecordStore.Product.ReceiptTitle
-        receiptType = ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
+        receiptType = My.Forms.frmInvoiceDetail.cboReceiptType.SelectedIndex
         ' The receipt type decides the prefix of the receipt number label.
         If receiptType = ResourceReader.ReadInt32(204672) Then
-            Me.lblReceiptNo.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.lblReceiptNo.Text = StringTable2.GetString(323279) & My.Forms.frmInvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
         Else
-            Me.lblReceiptNo.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+            Me.lblReceiptNo.Text = StringTable2.GetString(295544) & My.Forms.frmInvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
         End If
         Me.txtFooter.Text = "" & Trim(RecordStore.Product.FooterText)
-        Me.lblStubReceiptNo.Text = StringTable2.GetString(326240) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+        Me.lblStubReceiptNo.Text = StringTable2.GetString(326240) & My.Forms.frmInvoiceDetail.txtReceiptNo.Text & StringTable2.GetString(10647)
     End Sub
 End Class

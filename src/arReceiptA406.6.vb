@@ -16,8 +16,8 @@ Partial Public Class arReceiptA406
         ' template index, shifted by an offset read from resources, onto cases 0 to 8. An
         ' index outside that range matches no case, and all three captions keep their designed
         ' text.
-        If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox) = (ResourceReader.ReadInt32(204676) <> 0) Then
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(204680)
+        If BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkStandardNote) = (ResourceReader.ReadInt32(204676) <> 0) Then
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboTemplate) - ResourceReader.ReadInt32(204680)
                 Case 0
                     Me.txtVATInv1.Text = StringTable2.GetString(61895)
                     Me.txtVATInv2.Text = StringTable2.GetString(324327)
@@ -59,7 +59,7 @@ Partial Public Class arReceiptA406
         Else
             ' In this table several templates print the user's VAT note as the first caption
             ' instead of a fixed string.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(204700)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboTemplate) - ResourceReader.ReadInt32(204700)
                 Case 0
                     Me.txtVATInv1.Text = StringTable2.GetString(61895)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
@@ -67,44 +67,44 @@ Partial Public Class arReceiptA406
                     Me.txtVATInv1.Text = StringTable2.GetString(61924)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 2
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 3
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 4
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 5
                     Me.txtVATInv1.Text = StringTable2.GetString(325741)
                     Me.txtVATInv3.Text = StringTable2.GetString(326111)
                 Case 6
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 7
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
                 Case 8
-                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    Me.txtVATInv1.Text = SelfHolder042.Execute(ReportContext.ActiveDocument.frmInvoiceDetail.txtVATNote.Text)
                     Me.txtVATInv3.Text = StringTable2.GetString(326249)
             End Select
         End If
         ' Visibility is set here only when the buyer box is empty. Otherwise the control keeps
         ' its current state.
-        If ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox.Text = "" Then
+        If ReportContext.ActiveDocument.frmInvoiceDetail.txtBuyer.Text = "" Then
             Holder009.Invoke(Me.txtVATDemo2, ResourceReader.ReadInt32(204712) <> 0)
         End If
         ' _cacheLimit decides which demo text goes into the first demo field. If neither
         ' condition holds, the field keeps its text.
-        If _cacheLimit = ResourceReader.ReadInt32(204716) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox.Text) = "") = (ResourceReader.ReadInt32(204728) <> 0)) Then
-            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceTextBox.Text
-        ElseIf ((_cacheLimit = ResourceReader.ReadInt32(204732)) = (ResourceReader.ReadInt32(204736) <> 0)) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox.Text) = "") = (ResourceReader.ReadInt32(204748) <> 0)) Then
-            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.InvoiceDetail._headerInvoiceCopyTextBox.Text
+        If _cacheLimit = ResourceReader.ReadInt32(204716) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText1.Text) = "") = (ResourceReader.ReadInt32(204728) <> 0)) Then
+            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText1.Text
+        ElseIf ((_cacheLimit = ResourceReader.ReadInt32(204732)) = (ResourceReader.ReadInt32(204736) <> 0)) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText2.Text) = "") = (ResourceReader.ReadInt32(204748) <> 0)) Then
+            Me.txtVATDemo1.Text = ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText2.Text
         End If
         ' The same path, the data folder text plus the product logo file, is tested here and
         ' loaded on the next matching line. Both places must stay in step.
         If SlotHolder115.Execute(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo) Then
                 Me.picLogo.Image = SelfHolder013.Execute(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(204752) <> 0)
                 AssetHolder2.Invoke(Me.picLogo)
@@ -144,10 +144,10 @@ Partial Public Class arReceiptA406
         End If
         ' The branch name is wrapped between two table strings after the company name.
         ' Otherwise the company name appears alone.
-        If (RecordStore.Product.Branch = "") = (ResourceReader.ReadInt32(204812) <> 0) Then
+        If (RecordStore.Product.BranchName = "") = (ResourceReader.ReadInt32(204812) <> 0) Then
             ' The leading empty string makes the result a String even when the first value is
             ' Nothing. The same pattern is used in the assignments below.
-            Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName) & StringTable2.GetString(344) & RecordStore.Product.Branch & StringTable2.GetString(24774)
+            Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName) & StringTable2.GetString(344) & RecordStore.Product.BranchName & StringTable2.GetString(24774)
         Else
             Me.txtCustomerCode.Text = "" & SelfHolder042.Execute(RecordStore.Product.CompanyName)
         End If
@@ -186,13 +186,13 @@ Partial Public Class arReceiptA406
         If RecordStore.Product.IsBilingual = (ResourceReader.ReadInt32(205036) <> 0) Then
             ' The district value selects a different separator pattern between the address
             ' parts.
-            If SelfHolder042.Execute(RecordStore.Product.Area) = StringTable2.GetString(109006) Then
-                Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69591) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
+            If SelfHolder042.Execute(RecordStore.Product.District) = StringTable2.GetString(109006) Then
+                Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69591) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
             Else
-                Me.txtAddress.Text = "" & SelfHolder042.Execute(RecordStore.Product.Street) & StringTable2.GetString(69574) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69581) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
+                Me.txtAddress.Text = "" & SelfHolder042.Execute(RecordStore.Product.Street) & StringTable2.GetString(69574) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69581) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
             End If
         Else
-            Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Area) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Provincia) & StringTable2.GetString(130359) & strInvoiceNum1
+            Me.txtAddress.Text = "" & RecordStore.Product.Street & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Ward) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.District) & StringTable2.GetString(69588) & SelfHolder042.Execute(RecordStore.Product.Province) & StringTable2.GetString(130359) & strInvoiceNum1
         End If
 
         ' The phone and fax line is added only under this condition. Otherwise the address
@@ -200,52 +200,52 @@ Partial Public Class arReceiptA406
         If ((RecordStore.Product.Phone = "") = (ResourceReader.ReadInt32(205188) <> 0)) Or ((RecordStore.Product.Fax = "") = (ResourceReader.ReadInt32(205200) <> 0)) Then
             Me.txtAddress.Text = Me.txtAddress.Text & StringTable2.GetString(130359) & strDay1
         End If
-        Me.txtCompanyTaxCode.Text = "" & RecordStore.Product.TaxNumber
+        Me.txtCompanyTaxCode.Text = "" & RecordStore.Product.TaxCode
         ' Keeps the entry form in a local so the remaining reads stay short.
-        frm = ReportContext.ActiveDocument.InvoiceDetail
-        Me.txtInvoiceNo.Text = SelfHolder042.Execute(frm._invoiceIdTextBox.Text)
+        frm = ReportContext.ActiveDocument.frmInvoiceDetail
+        Me.txtInvoiceNo.Text = SelfHolder042.Execute(frm.txtInvoiceNo.Text)
         ' The barcode encodes the same invoice number that is printed as text. Both read the
         ' same form field.
-        ClosingHolder.Invoke(Me.barInvoiceNo, SelfHolder042.Execute(frm._invoiceIdTextBox.Text))
-        Me.txtCustomerName.Text = SelfHolder042.Execute(frm._customerFullNameTextBox.Text)
+        ClosingHolder.Invoke(Me.barInvoiceNo, SelfHolder042.Execute(frm.txtInvoiceNo.Text))
+        Me.txtCustomerName.Text = SelfHolder042.Execute(frm.txtBuyer.Text)
         ' When this check fails, the deposit is cleared explicitly so that no earlier value is
         ' printed.
-        If SlotHolder078.Execute(PloverHolder.Invoke(frm._signMoneyTextBox), ResourceReader.ReadInt32(205204), ResourceReader.ReadInt32(205208) <> 0) Then
-            Me.txtDepositValue.Text = SelfHolder042.Execute(frm._signMoneyTextBox.Text)
+        If SlotHolder078.Execute(PloverHolder.Invoke(frm.txtDeposit), ResourceReader.ReadInt32(205204), ResourceReader.ReadInt32(205208) <> 0) Then
+            Me.txtDepositValue.Text = SelfHolder042.Execute(frm.txtDeposit.Text)
         Else
             Me.txtDepositValue.Text = ""
         End If
-        Me.txtTotal.Text = "" & SelfHolder042.Execute(frm._grandTotalTextBox.Text)
-        Me.txtVATAmount.Text = "" & SelfHolder042.Execute(frm._vatTextBox.Text)
-        Me.txtPaymentMethod.Text = "" & frm._payMethodComboBox.Text
+        Me.txtTotal.Text = "" & SelfHolder042.Execute(frm.txtTotal.Text)
+        Me.txtVATAmount.Text = "" & SelfHolder042.Execute(frm.txtVATAmount.Text)
+        Me.txtPaymentMethod.Text = "" & frm.cboPaymentMethod.Text
         ' The customer address is filled only when the total passes this check. Otherwise the
         ' field keeps its designed value.
-        If SlotHolder078.Execute(PloverHolder.Invoke(frm._grandTotalTextBox), ResourceReader.ReadInt32(205212), ResourceReader.ReadInt32(205216) <> 0) Then
-            Me.txtCustomerAddress.Text = frm._addressTextBox.Text
+        If SlotHolder078.Execute(PloverHolder.Invoke(frm.txtTotal), ResourceReader.ReadInt32(205212), ResourceReader.ReadInt32(205216) <> 0) Then
+            Me.txtCustomerAddress.Text = frm.txtAddress.Text
         End If
-        Me.txtBuyerTaxCode.Text = "" & frm._customerTaxIdTextBox.Text
-        Me.txtBuyerAccount.Text = "" & frm.txtBankAccountNo.Text
+        Me.txtBuyerTaxCode.Text = "" & frm.txtCustomerTaxCode.Text
+        Me.txtBuyerAccount.Text = "" & frm.txtAccountNo.Text
         ' The due date goes through several conversions before it is formatted. The delivery
         ' date is formatted directly. Each uses a date format read from resources.
-        Me.txtDueDate.Text = "" & InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm._dateDuePicker)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
-        Me.txtDeliveryDate.Text = "" & InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpShipDate), CType(ResourceReader.ReadInt32(205224), DateFormat))
-        Me.txtRemark.Text = "" & frm._remarkTextBox.Text
+        Me.txtDueDate.Text = "" & InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDueDate)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
+        Me.txtDeliveryDate.Text = "" & InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(205224), DateFormat))
+        Me.txtRemark.Text = "" & frm.txtRemark.Text
         ' The barcode's visibility follows the barcode check box on the form.
-        If BoolConverter.Invoke(frm._printBarcodeCheckBox) Then
+        If BoolConverter.Invoke(frm.chkBarcode) Then
             Holder009.Invoke(Me.barInvoiceNo, ResourceReader.ReadInt32(205228) <> 0)
         Else
             Holder009.Invoke(Me.barInvoiceNo, ResourceReader.ReadInt32(205232) <> 0)
         End If
         ' The value and its label are switched together, so the label never prints without its
         ' date. The delivery date below follows the same rule.
-        If BoolConverter.Invoke(frm._dateDueCheckBox) Then
+        If BoolConverter.Invoke(frm.chkDueDate) Then
             Holder009.Invoke(Me.txtDueDate, ResourceReader.ReadInt32(205236) <> 0)
             Holder009.Invoke(Me.lblDueDate, ResourceReader.ReadInt32(205240) <> 0)
         Else
             Holder009.Invoke(Me.txtDueDate, ResourceReader.ReadInt32(205244) <> 0)
             Holder009.Invoke(Me.lblDueDate, ResourceReader.ReadInt32(205248) <> 0)
         End If
-        If BoolConverter.Invoke(frm.chkShowDeliveryDate) Then
+        If BoolConverter.Invoke(frm.chkDeliveryDate) Then
             Holder009.Invoke(Me.txtDeliveryDate, ResourceReader.ReadInt32(205252) <> 0)
             Holder009.Invoke(Me.lblDeliveryDate, ResourceReader.ReadInt32(205256) <> 0)
         Else
