@@ -15,7 +15,7 @@ Partial Public Class arReceiptA407
         c.Orientation = CType(Global.Support.ResourceReader.ReadInt32(208080), PageOrientation)
         ' Only these three modes set the paper. Any other value leaves the paper kind and size as
         ' they were, while margins and orientation above are still applied.
-        Select Case Global.Support.ReportContext.ActiveDocument.Settings.ShowValue
+        Select Case Global.Support.ReportContext.ActiveDocument.HIS.ShowValue
             Case HISShow.PortraitA4A5
                 c.PaperKind = CType(Global.Support.ResourceReader.ReadInt32(208084), Drawing.Printing.PaperKind)
             Case HISShow.LandscapeA4
@@ -64,7 +64,7 @@ Partial Public Class arReceiptA407
         Label33.Text = ""
         ' Label34 gets its caption from entry 232 of the string table.
         Label34.Text = Global.Support.StringTable2.GetString(232)
-        TextBox1.Text = Trim(CStr(Global.Support.ReportContext.ActiveDocument.Settings.ReceiptCaption))
+        TextBox1.Text = Trim(CStr(Global.Support.ReportContext.ActiveDocument.HIS.ReceiptCaption))
     End Sub
 
 

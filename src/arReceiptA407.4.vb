@@ -30,27 +30,27 @@ Partial Public Class arReceiptA407
             End With
         Else
             With ReportContext.ActiveDocument.InvoiceDetail
-                If ._chkPrintMoney.Checked Then
+                If .chkMostrarValores.Checked Then
                     ' CDbl raises an error when a source field is empty or not a number, so every
                     ' amount field on the form must hold parseable text whenever values are shown.
-                    txtSubtotal.Text = Format(CDbl(._netTotalTextBox.Text), StringTable2.GetString(9062))
-                    txtDescuento.Text = Format(CDbl(._discountTextBox.Text), StringTable2.GetString(9062))
-                    lblPorcentaje.Text = StringTable2.GetString(295484) & ._vatRateTextBox.Text & StringTable2.GetString(10647)
-                    txtRetencion.Text = Format(CDbl(.txtWithholdingAmount.Text), StringTable2.GetString(9062))
-                    txtOtrosDescuentos.Text = Format(CDbl(.txtAdditionsValue.Text), StringTable2.GetString(9062))
+                    txtSubtotal.Text = Format(CDbl(.txtSubtotal.Text), StringTable2.GetString(9062))
+                    txtDescuento.Text = Format(CDbl(.txtValorDescuento.Text), StringTable2.GetString(9062))
+                    lblPorcentaje.Text = StringTable2.GetString(295484) & .txtPorcentaje.Text & StringTable2.GetString(10647)
+                    txtRetencion.Text = Format(CDbl(.txtRetencion.Text), StringTable2.GetString(9062))
+                    txtOtrosDescuentos.Text = Format(CDbl(.txtOtrosValores.Text), StringTable2.GetString(9062))
 
-                    If .cmbInvoiceType.SelectedIndex = ResourceReader.ReadInt32(208188) Then
-                        txtNeto.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text) - CDbl(txtOtrosDescuentos.Text), StringTable2.GetString(9062))
+                    If .cmbTipoDocumento.SelectedIndex = ResourceReader.ReadInt32(208188) Then
+                        txtNeto.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text) - CDbl(txtOtrosDescuentos.Text), StringTable2.GetString(9062))
                     Else
-                        txtNeto.Text = Format(CDbl(._netTotalTextBox.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text), StringTable2.GetString(9062))
+                        txtNeto.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text), StringTable2.GetString(9062))
                     End If
 
                     txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
-                    txtTotalLetras.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(txtTotal.Text)))
+                    txtTotalLetras.Text = StringDateHelpers.ConvertCharacterSet(NumeroALetras(CDbl(txtTotal.Text)))
 
-                    If ._chkPrintDescription.Checked Then
+                    If .chkConcepto.Checked Then
                         ' Removes every occurrence of the string before trimming the result.
-                        txtConcepto.Text = "" & Replace(.txtConcept.Text, StringTable2.GetString(232), "").Trim()
+                        txtConcepto.Text = "" & Replace(.txtConcepto.Text, StringTable2.GetString(232), "").Trim()
                     Else
                         txtConcepto.Text = ""
                     End If
@@ -58,7 +58,7 @@ Partial Public Class arReceiptA407
                     ' Cases 2 to 4 also copy the bank and account number. Any other index, such as
                     ' -1 with nothing selected, leaves the payment boxes and bank fields
                     ' untouched.
-                    Select Case ._payMethodComboBox.SelectedIndex
+                    Select Case .cmbFormaPago.SelectedIndex
                         Case 0
                             chkFormaPago1.Checked = ResourceReader.ReadInt32(208192) <> 0
                             chkFormaPago2.Checked = ResourceReader.ReadInt32(208196) <> 0
@@ -74,8 +74,8 @@ Partial Public Class arReceiptA407
                             chkFormaPago2.Checked = ResourceReader.ReadInt32(208228) <> 0
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208232) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208236) <> 0
-                            txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
+                            txtBanco.Text = .cmbBanco.Text
+                            txtNumeroCuenta.Text = .txtNumeroCuenta.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208240) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208244) <> 0
                         Case 3
@@ -83,8 +83,8 @@ Partial Public Class arReceiptA407
                             chkFormaPago2.Checked = ResourceReader.ReadInt32(208252) <> 0
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208256) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208260) <> 0
-                            txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
+                            txtBanco.Text = .cmbBanco.Text
+                            txtNumeroCuenta.Text = .txtNumeroCuenta.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208264) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208268) <> 0
                         Case 4
@@ -92,31 +92,31 @@ Partial Public Class arReceiptA407
                             chkFormaPago2.Checked = ResourceReader.ReadInt32(208276) <> 0
                             chkFormaPago3.Checked = ResourceReader.ReadInt32(208280) <> 0
                             chkFormaPago4.Checked = ResourceReader.ReadInt32(208284) <> 0
-                            txtBanco.Text = ._bankComboBox.Text
-                            txtNumeroCuenta.Text = .txtBankAccountNo.Text
+                            txtBanco.Text = .cmbBanco.Text
+                            txtNumeroCuenta.Text = .txtNumeroCuenta.Text
                             lblBanco.Visible = ResourceReader.ReadInt32(208288) <> 0
                             lblNumeroCuenta.Visible = ResourceReader.ReadInt32(208292) <> 0
                     End Select
 
-                    txtObservacion.Text = ._remarkTextBox.Text
+                    txtObservacion.Text = .txtObservacion.Text
                 Else
                     ' Every amount gets the same placeholder text and the words line is cleared.
                     ' The percentage label is still built.
-                    txtSubtotal.Text = .txtEmptyValue.Text
-                    txtDescuento.Text = .txtEmptyValue.Text
-                    lblPorcentaje.Text = StringTable2.GetString(295484) & ._vatRateTextBox.Text & StringTable2.GetString(10647)
-                    txtRetencion.Text = .txtEmptyValue.Text
-                    txtOtrosDescuentos.Text = .txtEmptyValue.Text
-                    txtNeto.Text = .txtEmptyValue.Text
-                    txtTotal.Text = .txtEmptyValue.Text
+                    txtSubtotal.Text = .txtTextoSinValores.Text
+                    txtDescuento.Text = .txtTextoSinValores.Text
+                    lblPorcentaje.Text = StringTable2.GetString(295484) & .txtPorcentaje.Text & StringTable2.GetString(10647)
+                    txtRetencion.Text = .txtTextoSinValores.Text
+                    txtOtrosDescuentos.Text = .txtTextoSinValores.Text
+                    txtNeto.Text = .txtTextoSinValores.Text
+                    txtTotal.Text = .txtTextoSinValores.Text
                     txtTotalLetras.Text = ""
                 End If
 
-                If RecordStore.Product.ShowLogo Then
+                If RecordStore.Product.ImprimirLogo Then
                     ' The logo path is the folder value joined directly to the file name. No
                     ' separator is added, so one value must supply it.
-                    If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-                        picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    If File.Exists(DatabaseModule.MessageText & RecordStore.Product.ArchivoLogo) Then
+                        picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.ArchivoLogo)
                         picLogo.Visible = ResourceReader.ReadInt32(208296) <> 0
                     Else
                         picLogo.Visible = ResourceReader.ReadInt32(208300) <> 0
@@ -127,15 +127,15 @@ Partial Public Class arReceiptA407
 
                 ' The legend text and its font are set only on this path. Otherwise lblLeyenda
                 ' keeps its designer settings.
-                If RecordStore.Product.ShowLegend Then
-                    If If(StrComp(Trim(RecordStore.Product.LegendText), "", If(ResourceReader.ReadInt32(208308) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208312), 1, 0) = ResourceReader.ReadInt32(208316) Then
-                        lblLeyenda.Text = StringTable2.GetString(303845) & RecordStore.Product.LegendText & StringTable2.GetString(24774)
+                If RecordStore.Product.MostrarLeyenda Then
+                    If If(StrComp(Trim(RecordStore.Product.Leyenda), "", If(ResourceReader.ReadInt32(208308) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208312), 1, 0) = ResourceReader.ReadInt32(208316) Then
+                        lblLeyenda.Text = StringTable2.GetString(303845) & RecordStore.Product.Leyenda & StringTable2.GetString(24774)
                         lblLeyenda.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(208320))
                     End If
                 End If
 
-                If ReportContext.ActiveDocument.InvoiceDetail._dateDueCheckBox.Checked Then
-                    lblFechaVencimiento.Text = Format(ReportContext.ActiveDocument.InvoiceDetail._dateDuePicker.Value, StringTable2.GetString(22572))
+                If frmInvoiceDetail.chkFechaVencimiento.Checked Then
+                    lblFechaVencimiento.Text = Format(frmInvoiceDetail.dtpFechaVencimiento.Value, StringTable2.GetString(22572))
                     lblFechaVencimiento.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(208324))
                 End If
             End With
@@ -144,22 +144,22 @@ Partial Public Class arReceiptA407
         ' From here on the code runs in both branches, so the company, document number and
         ' addresses are filled even when the amounts were cleared. Concatenating with "" turns
         ' Nothing into an empty string.
-        lblEmpresa.Text = "" & RecordStore.Product.CompanyName
+        lblEmpresa.Text = "" & RecordStore.Product.NombreEmpresa
 
-        Select Case ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex
+        Select Case frmInvoiceDetail.cmbTipoDocumento.SelectedIndex
             Case ResourceReader.ReadInt32(208328)
-                lblNumeroDocumento.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                lblNumeroDocumento.Text = StringTable2.GetString(323279) & frmInvoiceDetail.txtNumeroDocumento.Text & StringTable2.GetString(10647)
             Case Else
-                lblNumeroDocumento.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.InvoiceDetail._invoiceIdTextBox.Text & StringTable2.GetString(10647)
+                lblNumeroDocumento.Text = StringTable2.GetString(295544) & frmInvoiceDetail.txtNumeroDocumento.Text & StringTable2.GetString(10647)
         End Select
 
-        txtDireccionMatriz.Text = "" & Trim(RecordStore.Product.Address)
+        txtDireccionMatriz.Text = "" & Trim(RecordStore.Product.DireccionMatriz)
 
         ' In the other case the head-office address is printed in the branch field.
         If If(StrComp(RecordStore.Product.DireccionSucursal, "", If(ResourceReader.ReadInt32(208332) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208336), 1, 0) = ResourceReader.ReadInt32(208340) Then
             txtDireccionSucursal.Text = "" & Trim(RecordStore.Product.DireccionSucursal)
         Else
-            txtDireccionSucursal.Text = "" & Trim(RecordStore.Product.Address)
+            txtDireccionSucursal.Text = "" & Trim(RecordStore.Product.DireccionMatriz)
         End If
     End Sub
 
