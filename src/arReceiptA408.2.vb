@@ -76,7 +76,7 @@ Partial Public Class arReceiptA408
         Support.ContextMenu.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211328), PageOrientation))
         ' The company paper setting picks the paper kind; any value other than 0, 1 or 2 leaves
         ' the paper kind as the page settings already had it.
-        Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Settings.Paper)
+        Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.CompInfo.Paper)
             Case 0
                 Support.Holder1142.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211332), System.Drawing.Printing.PaperKind))
             Case 1
@@ -125,7 +125,7 @@ Partial Public Class arReceiptA408
         Support.ProtectedSelfHolder040.Invoke(ItemTotalBox, Support.StringTable2.GetString(232))
         ' The footer takes the company receipt note after two transformations, so changing the
         ' note in settings changes every receipt.
-        Support.TextSetter.Invoke(FooterNoteLabel, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Settings.ReceiptNote)))
+        Support.TextSetter.Invoke(FooterNoteLabel, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CompInfo.ReceiptNote)))
     End Sub
 
 #End Region

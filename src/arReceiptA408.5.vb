@@ -16,11 +16,11 @@ Partial Public Class arReceiptA408
         Dim detailForm As frmInvoiceDetail
         ' The checkbox becomes 1 or 0 and is compared with a stored number, so which title
         ' table applies depends on that number as well as the checkbox.
-        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkSmallFormat), 1, 0) = ResourceReader.ReadInt32(211476))
+        Dim condition As Boolean = (If(BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkSmallFormat), 1, 0) = ResourceReader.ReadInt32(211476))
         If condition Then
             ' The case index is the document type minus a stored offset. An index outside 0 to
             ' 8 matches no case, so both labels keep whatever text they already had.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(211480)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboDocumentType) - ResourceReader.ReadInt32(211480)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                     TextSetter.Invoke(lblSubTitle, StringTable2.GetString(324327))
@@ -52,41 +52,41 @@ Partial Public Class arReceiptA408
             ' This branch uses its own stored offset and never writes lblSubTitle. Cases 0, 1
             ' and 5 use fixed strings; every other case takes the title typed on the invoice
             ' screen.
-            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType) - ResourceReader.ReadInt32(211500)
+            Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboDocumentType) - ResourceReader.ReadInt32(211500)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61924))
                 Case 2
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtDocumentTitle)))
             End Select
         End If
 
         ' There is no else, so when the test fails lblReference keeps its prior state.
-        condition = (SlotHolder106.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox), "", ResourceReader.ReadInt32(211504) <> 0) = ResourceReader.ReadInt32(211508))
+        condition = (SlotHolder106.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtReference), "", ResourceReader.ReadInt32(211504) <> 0) = ResourceReader.ReadInt32(211508))
         If condition Then Holder009.Invoke(lblReference, ResourceReader.ReadInt32(211512) <> 0)
 
         ' The customer name takes priority; the account name is tried only when this whole
         ' test fails. And evaluates both operands, so every call in this test runs even when
         ' the first comparison is already false.
-        condition = (_lookupKey = ResourceReader.ReadInt32(211516)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox)), "", ResourceReader.ReadInt32(211520) <> 0) = ResourceReader.ReadInt32(211524), 1, 0) = ResourceReader.ReadInt32(211528))
+        condition = (_lookupKey = ResourceReader.ReadInt32(211516)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerName)), "", ResourceReader.ReadInt32(211520) <> 0) = ResourceReader.ReadInt32(211524), 1, 0) = ResourceReader.ReadInt32(211528))
         If condition Then
-            TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox))
+            TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerName))
         Else
-            condition = (If(_lookupKey = ResourceReader.ReadInt32(211532), 1, 0) = ResourceReader.ReadInt32(211536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox)), "", ResourceReader.ReadInt32(211540) <> 0) = ResourceReader.ReadInt32(211544), 1, 0) = ResourceReader.ReadInt32(211548))
-            If condition Then TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox))
+            condition = (If(_lookupKey = ResourceReader.ReadInt32(211532), 1, 0) = ResourceReader.ReadInt32(211536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtAccountName)), "", ResourceReader.ReadInt32(211540) <> 0) = ResourceReader.ReadInt32(211544), 1, 0) = ResourceReader.ReadInt32(211548))
+            If condition Then TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtAccountName))
         End If
 
         ' The same DayHolder.Run call is repeated when the image is loaded, so the checked
@@ -94,7 +94,7 @@ Partial Public Class arReceiptA408
         condition = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
         Dim condition2 As Boolean
         If condition Then
-            condition2 = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            condition2 = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.chkShowLogo)
             ' Only this path loads the product logo. It is also the only path that skips the
             ' four InstanceHolder126 calls made on the company, address, contact and legal
             ' boxes.
@@ -266,38 +266,38 @@ Partial Public Class arReceiptA408
         ProtectedSelfHolder040.Invoke(txtLegalInfo, DayHolder.Run("", RecordStore.Product.LegalNotice))
 
         ' Every client, payment, date and note field below reads from this one form reference.
-        detailForm = ReportContext.ActiveDocument.InvoiceDetail
-        ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Run(Holder045.Invoke(detailForm._customerNameTextBox)))
+        detailForm = ReportContext.ActiveDocument.InvoiceForm
+        ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))
         ' The same client name goes to both the text box and lblClientName.
-        ClosingHolder.Invoke(lblClientName, SelfHolder042.Run(Holder045.Invoke(detailForm._customerNameTextBox)))
-        ProtectedSelfHolder040.Invoke(txtReferenceNumber, SelfHolder042.Run(Holder045.Invoke(detailForm._referenceDocTextBox)))
+        ClosingHolder.Invoke(lblClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))
+        ProtectedSelfHolder040.Invoke(txtReferenceNumber, SelfHolder042.Run(Holder045.Invoke(detailForm.txtReference)))
         ' The else writes an empty string, so the payment box is set on every pass instead of
         ' keeping an earlier value.
-        condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm._payMethodComboBox), ResourceReader.ReadInt32(212004), ResourceReader.ReadInt32(212008) <> 0)
+        condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm.cboPaymentMode), ResourceReader.ReadInt32(212004), ResourceReader.ReadInt32(212008) <> 0)
         If condition2 Then
-            ProtectedSelfHolder040.Invoke(txtPaymentMode, SelfHolder042.Run(Holder045.Invoke(detailForm._payMethodComboBox)))
+            ProtectedSelfHolder040.Invoke(txtPaymentMode, SelfHolder042.Run(Holder045.Invoke(detailForm.cboPaymentMode)))
         Else
             ProtectedSelfHolder040.Invoke(txtPaymentMode, "")
         End If
         ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm._customerAddressTextBox))))
         ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm._customerAmphurTextBox))))
-        ProtectedSelfHolder040.Invoke(txtClientPhone, DayHolder.Run("", Holder045.Invoke(detailForm._telephoneTextBox)))
+        ProtectedSelfHolder040.Invoke(txtClientPhone, DayHolder.Run("", Holder045.Invoke(detailForm.txtPhone)))
         ' The test reads _customerAddressTextBox but the value copied is _addressTextBox. With no else,
         ' txtDeliveryAddress keeps its earlier text whenever the test fails.
         condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm._customerAddressTextBox), ResourceReader.ReadInt32(212012), ResourceReader.ReadInt32(212016) <> 0)
-        If condition2 Then ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm._addressTextBox))
-        ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Run("", Holder045.Invoke(detailForm._customerTaxIdTextBox)))
+        If condition2 Then ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm.txtAddress))
+        ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Run("", Holder045.Invoke(detailForm.txtTaxId)))
         ProtectedSelfHolder040.Invoke(txtClientRegistration, DayHolder.Run("", Holder045.Invoke(detailForm.txtRegistration)))
         ' The due date passes through GuaranteeHolder, SelfHolder042 and InstanceHolder070
         ' before formatting, while the delivery date is formatted straight from its picker.
         ' Each format is a stored number cast to DateFormat.
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder070.Run(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(detailForm._dateDuePicker)))), CType(ResourceReader.ReadInt32(212020), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(detailForm.dtpShipDate), CType(ResourceReader.ReadInt32(212024), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Run("", Holder045.Invoke(detailForm._remarkTextBox)))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder070.Run(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(detailForm.dtpDueDate)))), CType(ResourceReader.ReadInt32(212020), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(detailForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(212024), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Run("", Holder045.Invoke(detailForm.txtNotes)))
 
         ' Each option below writes a stored boolean in both branches, so the control state is
         ' set on every pass rather than carried over.
-        condition2 = BoolConverter.Invoke(detailForm.chkShowCustomer)
+        condition2 = BoolConverter.Invoke(detailForm.chkShowClientName)
         If condition2 Then
             Holder009.Invoke(lblClientName, ResourceReader.ReadInt32(212028) <> 0)
         Else
@@ -306,7 +306,7 @@ Partial Public Class arReceiptA408
 
         ' The due date text and its label are always set together; the delivery date pair
         ' below follows the same rule.
-        condition2 = BoolConverter.Invoke(detailForm._dateDueCheckBox)
+        condition2 = BoolConverter.Invoke(detailForm.chkShowDueDate)
         If condition2 Then
             Holder009.Invoke(txtDueDate, ResourceReader.ReadInt32(212036) <> 0)
             Holder009.Invoke(lblDueDate, ResourceReader.ReadInt32(212040) <> 0)
