@@ -13,8 +13,8 @@ Partial Public Class arReceiptA409
         ' The checkbox is turned into 1 or 0 and compared with a stored integer, so only a
         ' stored 0 or 1 can ever match. Each branch subtracts its own stored offset from
         ' SelectedIndex. A result outside 0 to 8 leaves the caption as it was.
-        If If(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneCheckBox.Checked, 1, 0) = ResourceReader.ReadInt32(215584) Then
-            Select Case ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex - ResourceReader.ReadInt32(215588)
+        If If(frmInvoiceDetail.RadioReceipt.Checked, 1, 0) = ResourceReader.ReadInt32(215584) Then
+            Select Case frmInvoiceDetail.ComboAccountGroup.SelectedIndex - ResourceReader.ReadInt32(215588)
                 Case 0
                     LabelReceiptPayment.Text = StringTable2.GetString(325544)
                 Case 1
@@ -37,7 +37,7 @@ Partial Public Class arReceiptA409
         Else
             ' Cases 3, 4, 6, 7 and 8 use the trimmed account name typed on the form instead of
             ' a fixed caption.
-            Select Case ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType.SelectedIndex - ResourceReader.ReadInt32(215592)
+            Select Case frmInvoiceDetail.ComboAccountGroup.SelectedIndex - ResourceReader.ReadInt32(215592)
                 Case 0
                     LabelReceiptPayment.Text = StringTable2.GetString(325544)
                 Case 1
@@ -45,38 +45,38 @@ Partial Public Class arReceiptA409
                 Case 2
                     LabelReceiptPayment.Text = StringTable2.GetString(325644)
                 Case 3
-                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
                 Case 4
-                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
                 Case 5
                     LabelReceiptPayment.Text = StringTable2.GetString(325741)
                 Case 6
-                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
                 Case 7
-                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
                 Case 8
-                    LabelReceiptPayment.Text = Trim(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox.Text)
+                    LabelReceiptPayment.Text = Trim(frmInvoiceDetail.TextAccountName.Text)
             End Select
         End If
 
         ' Visibility is set only when the remark is empty. With a remark, the title keeps its
         ' current visibility.
-        If ReportContext.ActiveDocument.InvoiceDetail._remarkTextBox.Text = "" Then
+        If frmInvoiceDetail.TextRemark.Text = "" Then
             LabelNoteTitle.Visible = ResourceReader.ReadInt32(215604) <> 0
         End If
 
         ' VB And does not short-circuit, so both sides are always evaluated. When neither
         ' branch matches, LabelReceiptFrom keeps its previous text. The test trims the field,
         ' but the untrimmed text is copied.
-        If _parityState = ResourceReader.ReadInt32(215608) And If(ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215620) Then
-            LabelReceiptFrom.Text = ReportContext.ActiveDocument.InvoiceDetail._customerNameTextBox.Text
-        ElseIf If(_parityState = ResourceReader.ReadInt32(215624), 1, 0) = ResourceReader.ReadInt32(215628) And If(ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215640) Then
-            LabelReceiptFrom.Text = ReportContext.ActiveDocument.InvoiceDetail._customerFullNameTextBox.Text
+        If _parityState = ResourceReader.ReadInt32(215608) And If(frmInvoiceDetail.TextReceivedFrom.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215620) Then
+            LabelReceiptFrom.Text = frmInvoiceDetail.TextReceivedFrom.Text
+        ElseIf If(_parityState = ResourceReader.ReadInt32(215624), 1, 0) = ResourceReader.ReadInt32(215628) And If(frmInvoiceDetail.TextPaidTo.Text.Trim() = "", 1, 0) = ResourceReader.ReadInt32(215640) Then
+            LabelReceiptFrom.Text = frmInvoiceDetail.TextPaidTo.Text
         End If
 
         '//============ Set Logo =============
         If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-            If ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox.Checked Then
+            If frmInvoiceDetail.CheckShowLogo.Checked Then
                 ' Image.FromFile keeps the file locked while the image is alive. It also
                 ' throws if the file is not a readable image, so the existence check alone
                 ' does not guarantee success.
@@ -128,22 +128,22 @@ Partial Public Class arReceiptA409
         Dim phoneText As String = String.Empty
         ' Phone text can take three shapes: both numbers, telephone only, or fax only. In any
         ' other case phoneText stays empty.
-        If If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(215732) Then
+        If If(RecordStore.Product.UseLocalLanguage, 1, 0) = ResourceReader.ReadInt32(215732) Then
             ' Both sides of each And are evaluated, and each side compares a 0/1 emptiness
             ' flag with a stored integer.
-            If If(RecordStore.Product.Phone = "", 1, 0) = ResourceReader.ReadInt32(215744) And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215756) Then
-                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Phone & StringTable2.GetString(295725) & RecordStore.Product.Fax
-            ElseIf If(RecordStore.Product.Phone = "", 1, 0) = ResourceReader.ReadInt32(215768) And RecordStore.Product.Fax = "" Then
-                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Phone
-            ElseIf RecordStore.Product.Phone = "" And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215796) Then
+            If If(RecordStore.Product.Telephone = "", 1, 0) = ResourceReader.ReadInt32(215744) And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215756) Then
+                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Telephone & StringTable2.GetString(295725) & RecordStore.Product.Fax
+            ElseIf If(RecordStore.Product.Telephone = "", 1, 0) = ResourceReader.ReadInt32(215768) And RecordStore.Product.Fax = "" Then
+                phoneText = StringTable2.GetString(295710) & RecordStore.Product.Telephone
+            ElseIf RecordStore.Product.Telephone = "" And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215796) Then
                 phoneText = StringTable2.GetString(295746) & RecordStore.Product.Fax
             End If
         Else
-            If If(RecordStore.Product.Phone = "", 1, 0) = ResourceReader.ReadInt32(215808) And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215820) Then
-                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Phone & StringTable2.GetString(295780) & RecordStore.Product.Fax
-            ElseIf If(RecordStore.Product.Phone = "", 1, 0) = ResourceReader.ReadInt32(215832) And RecordStore.Product.Fax = "" Then
-                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Phone
-            ElseIf RecordStore.Product.Phone = "" And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215860) Then
+            If If(RecordStore.Product.Telephone = "", 1, 0) = ResourceReader.ReadInt32(215808) And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215820) Then
+                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Telephone & StringTable2.GetString(295780) & RecordStore.Product.Fax
+            ElseIf If(RecordStore.Product.Telephone = "", 1, 0) = ResourceReader.ReadInt32(215832) And RecordStore.Product.Fax = "" Then
+                phoneText = StringTable2.GetString(295765) & RecordStore.Product.Telephone
+            ElseIf RecordStore.Product.Telephone = "" And If(RecordStore.Product.Fax = "", 1, 0) = ResourceReader.ReadInt32(215860) Then
                 phoneText = StringTable2.GetString(295797) & RecordStore.Product.Fax
             End If
         End If
@@ -161,17 +161,17 @@ Partial Public Class arReceiptA409
         End If
 
         '//============ Set Company Address =============
-        If If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(215928) Then
+        If If(RecordStore.Product.UseLocalLanguage, 1, 0) = ResourceReader.ReadInt32(215928) Then
             ' The address is built with one set of separators when the province equals one
             ' stored value, and another set otherwise. Both variants always append the
             ' separator and phoneText, even when phoneText is empty.
-            If Trim(RecordStore.Product.Provincia) = StringTable2.GetString(109006) Then
-                TextAddress.Text = "" & RecordStore.Product.Address & StringTable2.GetString(69591) & Trim(RecordStore.Product.Area) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
+            If Trim(RecordStore.Product.Province) = StringTable2.GetString(109006) Then
+                TextAddress.Text = "" & RecordStore.Product.Address & StringTable2.GetString(69591) & Trim(RecordStore.Product.District) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Province) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostCode) & StringTable2.GetString(130359) & phoneText
             Else
-                TextAddress.Text = "" & Trim(RecordStore.Product.Address) & StringTable2.GetString(69574) & Trim(RecordStore.Product.Area) & StringTable2.GetString(69581) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
+                TextAddress.Text = "" & Trim(RecordStore.Product.Address) & StringTable2.GetString(69574) & Trim(RecordStore.Product.District) & StringTable2.GetString(69581) & Trim(RecordStore.Product.Province) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostCode) & StringTable2.GetString(130359) & phoneText
             End If
         Else
-            TextAddress.Text = "" & RecordStore.Product.Address & StringTable2.GetString(69588) & Trim(RecordStore.Product.Area) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Provincia) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostalCode) & StringTable2.GetString(130359) & phoneText
+            TextAddress.Text = "" & RecordStore.Product.Address & StringTable2.GetString(69588) & Trim(RecordStore.Product.District) & StringTable2.GetString(69588) & Trim(RecordStore.Product.Province) & StringTable2.GetString(69588) & Trim(RecordStore.Product.PostCode) & StringTable2.GetString(130359) & phoneText
         End If
 
         ' The web line is appended when either emptiness test matches, because Or is used
@@ -181,46 +181,46 @@ Partial Public Class arReceiptA409
         End If
         ' Concatenating with "" turns a Nothing tax number into an empty string. The same
         ' pattern guards the fields below.
-        TextTaxId.Text = "" & RecordStore.Product.TaxNumber
+        TextTaxId.Text = "" & RecordStore.Product.TaxId
 
         '//============ Set Document Detail =============
         With ReportContext.ActiveDocument.InvoiceDetail
-            TextDocumentNo.Text = Trim(._invoiceIdTextBox.Text)
+            TextDocumentNo.Text = Trim(.TextDocumentNo.Text)
             ' The barcode uses the same trimmed document number as the text, so both show the
             ' same value.
-            BarcodeDocumentNo.Text = Trim(._invoiceIdTextBox.Text)
-            TextNote.Text = Trim(._remarkTextBox.Text)
+            BarcodeDocumentNo.Text = Trim(.TextDocumentNo.Text)
+            TextNote.Text = Trim(.TextRemark.Text)
             ' A failing check clears the name explicitly so no earlier value remains.
-            If SlotHolder078.Call(PloverHolder.Invoke(._customerNameTextBox), ResourceReader.ReadInt32(216096), ResourceReader.ReadInt32(216100) <> 0) Then
-                TextCustomerName.Text = Trim(._customerNameTextBox.Text)
+            If SlotHolder078.Call(PloverHolder.Invoke(.LookUpCustomer), ResourceReader.ReadInt32(216096), ResourceReader.ReadInt32(216100) <> 0) Then
+                TextCustomerName.Text = Trim(.LookUpCustomer.Text)
             Else
                 TextCustomerName.Text = ""
             End If
-            CustomerCode.Text = "" & Trim(._customerIdTextBox.Text)
-            TextContact.Text = "" & Trim(.txtAttention.Text)
-            TextDescription.Text = "" & ._remarkTextBox.Text
+            CustomerCode.Text = "" & Trim(.CustomerCode.Text)
+            TextContact.Text = "" & Trim(.TextContact.Text)
+            TextDescription.Text = "" & .TextDetail.Text
             ' Unlike the customer name, the address is not cleared when this check fails, so
             ' it keeps any previous text.
-            If SlotHolder078.Call(PloverHolder.Invoke(._customerIdTextBox), ResourceReader.ReadInt32(216104), ResourceReader.ReadInt32(216108) <> 0) Then
-                TextCustomerAddress.Text = ._addressTextBox.Text
+            If SlotHolder078.Call(PloverHolder.Invoke(.CustomerCode), ResourceReader.ReadInt32(216104), ResourceReader.ReadInt32(216108) <> 0) Then
+                TextCustomerAddress.Text = .TextAddress.Text
             End If
-            TextAmount.Text = "" & ._grandTotalTextBox.Text
-            TextAmountText.Text = "" & .txtAmountInWords.Text
+            TextAmount.Text = "" & .TextTotal.Text
+            TextAmountText.Text = "" & .TextTotalText.Text
             ' Trim returns a String, which is converted to Date implicitly. That conversion
             ' follows the current culture and throws when the text is not a date.
-            TextChequeDate.Text = "" & FormatDateTime(Trim(InstanceHolder115.Invoke(._datePaidPicker)), CType(ResourceReader.ReadInt32(216112), DateFormat))
-            TextDueDate.Text = "" & FormatDateTime(InstanceHolder115.Invoke(._dateDuePicker), CType(ResourceReader.ReadInt32(216116), DateFormat))
-            TextBank.Text = "" & ._bankComboBox.Text
+            TextChequeDate.Text = "" & FormatDateTime(Trim(InstanceHolder115.Invoke(.DateCheque)), CType(ResourceReader.ReadInt32(216112), DateFormat))
+            TextDueDate.Text = "" & FormatDateTime(InstanceHolder115.Invoke(.DateDue), CType(ResourceReader.ReadInt32(216116), DateFormat))
+            TextBank.Text = "" & .TextBank.Text
 
             ' In every visibility assignment below, the stored integer decides: nonzero shows
             ' the field, zero hides it.
-            If ._printBarcodeCheckBox.Checked Then
+            If .CheckShowBarcode.Checked Then
                 BarcodeDocumentNo.Visible = ResourceReader.ReadInt32(216120) <> 0
             Else
                 BarcodeDocumentNo.Visible = ResourceReader.ReadInt32(216124) <> 0
             End If
 
-            If .chkCheque.Checked Then
+            If .CheckCheque.Checked Then
                 TextChequeDate.Visible = ResourceReader.ReadInt32(216128) <> 0
                 LabelChequeDate.Visible = ResourceReader.ReadInt32(216132) <> 0
             Else
@@ -228,7 +228,7 @@ Partial Public Class arReceiptA409
                 LabelChequeDate.Visible = ResourceReader.ReadInt32(216140) <> 0
             End If
 
-            If ._dateDueCheckBox.Checked Then
+            If .CheckDueDate.Checked Then
                 TextDueDate.Visible = ResourceReader.ReadInt32(216144) <> 0
                 LabelDueDate.Visible = ResourceReader.ReadInt32(216148) <> 0
             Else
