@@ -29,31 +29,31 @@ Partial Public Class arReceiptA410
             End With
         Else
             With Support.ReportContext.ActiveDocument.InvoiceDetail
-                If Support.BoolConverter.Invoke(.chkAutoCalculate) Then
+                If Support.BoolConverter.Invoke(.chkCalculateTotals) Then
                     ' Each amount is read as a Double from the invoice form and formatted with
                     ' StringTable2 entry 9062. The net amount below parses these formatted texts
                     ' back, so this format must stay readable by DoubleConverter.
-                    Support.ProtectedSelfHolder040.Invoke(txtSubtotal, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(._netTotalTextBox)), Support.StringTable2.GetString(9062)))
-                    Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(._discountTextBox)), Support.StringTable2.GetString(9062)))
-                    Support.TextSetter.Invoke(txtRate, Support.InstanceHolder095.Run(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(._vatRateTextBox), Support.StringTable2.GetString(10647)))
-                    Support.ProtectedSelfHolder040.Invoke(txtTax, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(._vatTextBox)), Support.StringTable2.GetString(9062)))
-                    Support.ProtectedSelfHolder040.Invoke(txtFreight, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtFreight)), Support.StringTable2.GetString(9062)))
-                    If Support.ReceiptHolder.Invoke(.cmbInvoiceType) = Support.ResourceReader.ReadInt32(219672) Then
+                    Support.ProtectedSelfHolder040.Invoke(txtSubtotal, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtSubtotal)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtDiscountAmount)), Support.StringTable2.GetString(9062)))
+                    Support.TextSetter.Invoke(txtRate, Support.InstanceHolder095.Run(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(.txtTaxRate), Support.StringTable2.GetString(10647)))
+                    Support.ProtectedSelfHolder040.Invoke(txtTax, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtTax)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(txtFreight, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtFreightAmount)), Support.StringTable2.GetString(9062)))
+                    If Support.ReceiptHolder.Invoke(.cboTransactionType) = Support.ResourceReader.ReadInt32(219672) Then
                         ' This must run after txtDiscount, txtTax and txtFreight are set, because
                         ' it reads them back from this report rather than from the form. Example:
                         ' subtotal 100, discount 10, tax 5, freight 8 gives 77 here.
-                        Support.ProtectedSelfHolder040.Invoke(txtNetAmount, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(._netTotalTextBox)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtTax)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtFreight)), Support.StringTable2.GetString(9062)))
+                        Support.ProtectedSelfHolder040.Invoke(txtNetAmount, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtSubtotal)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtTax)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtFreight)), Support.StringTable2.GetString(9062)))
                     Else
                         ' Freight is left out for other transaction types. With the same numbers
                         ' (100 - 10 - 5) this gives 85.
-                        Support.ProtectedSelfHolder040.Invoke(txtNetAmount, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(._netTotalTextBox)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtTax)), Support.StringTable2.GetString(9062)))
+                        Support.ProtectedSelfHolder040.Invoke(txtNetAmount, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtSubtotal)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtTax)), Support.StringTable2.GetString(9062)))
                     End If
-                    Support.ProtectedSelfHolder040.Invoke(txtAmountDue, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtRemainPayment)), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Invoke(txtAmountDue, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtAmountDue)), Support.StringTable2.GetString(9062)))
                     ' This depends on txtAmountDue being set on the line above, because the
                     ' wording is built from that report field's formatted text, not from the form.
                     Support.ProtectedSelfHolder040.Invoke(txtAmountText, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Run(Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtAmountDue)))))
-                    If Support.BoolConverter.Invoke(._printRemarkCheckBox) Then
-                        Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Run("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Run(Support.Holder045.Invoke(._remarkTextBox)), Support.StringTable2.GetString(232), "")))
+                    If Support.BoolConverter.Invoke(.chkPrintRemarks) Then
+                        Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Run("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Run(Support.Holder045.Invoke(.txtRemarks)), Support.StringTable2.GetString(232), "")))
                     Else
                         Support.ProtectedSelfHolder040.Invoke(txtRemarks, "")
                     End If
@@ -105,13 +105,13 @@ Partial Public Class arReceiptA410
                 Else
                     ' When totals are not calculated, every amount shows the form's zero-amount
                     ' text. The tax rate is still printed and the amount in words is blanked.
-                    Support.ProtectedSelfHolder040.Invoke(txtSubtotal, Support.Holder045.Invoke(.txtEmptyValue))
-                    Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.Holder045.Invoke(.txtEmptyValue))
-                    Support.TextSetter.Invoke(txtRate, Support.InstanceHolder095.Run(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(._vatRateTextBox), Support.StringTable2.GetString(10647)))
-                    Support.ProtectedSelfHolder040.Invoke(txtTax, Support.Holder045.Invoke(.txtEmptyValue))
-                    Support.ProtectedSelfHolder040.Invoke(txtFreight, Support.Holder045.Invoke(.txtEmptyValue))
-                    Support.ProtectedSelfHolder040.Invoke(txtNetAmount, Support.Holder045.Invoke(.txtEmptyValue))
-                    Support.ProtectedSelfHolder040.Invoke(txtAmountDue, Support.Holder045.Invoke(.txtEmptyValue))
+                    Support.ProtectedSelfHolder040.Invoke(txtSubtotal, Support.Holder045.Invoke(.txtZeroAmount))
+                    Support.ProtectedSelfHolder040.Invoke(txtDiscount, Support.Holder045.Invoke(.txtZeroAmount))
+                    Support.TextSetter.Invoke(txtRate, Support.InstanceHolder095.Run(Support.StringTable2.GetString(295484), Support.Holder045.Invoke(.txtTaxRate), Support.StringTable2.GetString(10647)))
+                    Support.ProtectedSelfHolder040.Invoke(txtTax, Support.Holder045.Invoke(.txtZeroAmount))
+                    Support.ProtectedSelfHolder040.Invoke(txtFreight, Support.Holder045.Invoke(.txtZeroAmount))
+                    Support.ProtectedSelfHolder040.Invoke(txtNetAmount, Support.Holder045.Invoke(.txtZeroAmount))
+                    Support.ProtectedSelfHolder040.Invoke(txtAmountDue, Support.Holder045.Invoke(.txtZeroAmount))
                     Support.ProtectedSelfHolder040.Invoke(txtAmountText, "")
                 End If
                 ' The serial reference field is made visible or hidden on every path. Its text is
@@ -139,7 +139,7 @@ Partial Public Class arReceiptA410
                     End If
                 End If
                 ' This reads the same InvoiceDetail as the With block, through the full path.
-                If Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._showIdCheckBox) Then
+                If Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkServiceCode) Then
                     Support.TextSetter.Invoke(Me.txtLineAmountServiceCodeLine1, Support.SlotHolder026.Run(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtServiceCode), Support.StringTable2.GetString(22572)))
                     Support.Holder0452.Invoke(Me.txtLineAmountServiceCodeLine1, Support.SharedHolder015.Run(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(219812)))
                 End If
@@ -150,7 +150,7 @@ Partial Public Class arReceiptA410
         ' still reads the active invoice's transaction type and tariff number.
         Support.TextSetter.Invoke(Me.txtLineAmountNumberOfDecimals, Support.DayHolder.Run("", Support.RecordStore.Product.NumberOfDecimals))
         ' The transaction type picks which StringTable2 prefix goes in front of the tariff number.
-        Dim sCode As Integer = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cmbInvoiceType)
+        Dim sCode As Integer = Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.cboTransactionType)
         If sCode = Support.ResourceReader.ReadInt32(219816) Then
             Support.TextSetter.Invoke(Me.txtImportTariffNumberCode1, Support.InstanceHolder095.Run(Support.StringTable2.GetString(323279), Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.txtTariffNumber), Support.StringTable2.GetString(10647)))
         Else

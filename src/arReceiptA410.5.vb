@@ -18,13 +18,13 @@ Partial Public Class arReceiptA410
 
         ' chkArabic is turned into 0 or 1 and compared with a stored value. The result picks which
         ' caption table below is used.
-        Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkArabic), 1, 0) = ResourceReader.ReadInt32(219832))
+        Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.chkArabic), 1, 0) = ResourceReader.ReadInt32(219832))
 
         If condition Then
 
             ' There is no Case Else. A rate index outside 0 to 8 after the offset leaves
             ' TextBox243 with whatever text it already held.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail._taxTypeComboBox) - ResourceReader.ReadInt32(219836)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.cboRateID) - ResourceReader.ReadInt32(219836)
                 Case 0
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325544))
                 Case 1
@@ -49,7 +49,7 @@ Partial Public Class arReceiptA410
             ' This uses the same index range as the first table. Cases 3, 4, 6, 7 and 8 show the
             ' currency name from the invoice form instead of a fixed caption, while 0, 1, 2 and 5
             ' share the fixed captions.
-            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetail._taxTypeComboBox) - ResourceReader.ReadInt32(219840)
+            Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.cboRateID) - ResourceReader.ReadInt32(219840)
                 Case 0
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325544))
                 Case 1
@@ -57,43 +57,43 @@ Partial Public Class arReceiptA410
                 Case 2
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325644))
                 Case 3
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
                 Case 4
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
                 Case 5
                     TextSetter.Apply(TextBox243, StringTable2.GetString(325741))
                 Case 6
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
                 Case 7
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
                 Case 8
-                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCurrency)))
+                    TextSetter.Apply(TextBox243, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.lblCurrencyName)))
             End Select
         End If
 
-        condition = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._referenceDocTextBox), "", ResourceReader.ReadInt32(219844) <> 0) = ResourceReader.ReadInt32(219848)
+        condition = SlotHolder106.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference), "", ResourceReader.ReadInt32(219844) <> 0) = ResourceReader.ReadInt32(219848)
         ' Visibility changes only when the reference test holds; otherwise lblReference keeps its
         ' current state.
         If condition Then Holder009.Apply(lblReference, ResourceReader.ReadInt32(219852) <> 0)
 
         ' The primary bank code is used only for the matching record index. The alternate code is
         ' tried only when this test fails, and if both fail LblCodeBanque keeps its earlier text.
-        condition = (_recordIndex = ResourceReader.ReadInt32(219856)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._bankBranchTextBox)), "", ResourceReader.ReadInt32(219860) <> 0) = ResourceReader.ReadInt32(219864), 1, 0) = ResourceReader.ReadInt32(219868))
+        condition = (_recordIndex = ResourceReader.ReadInt32(219856)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCode)), "", ResourceReader.ReadInt32(219860) <> 0) = ResourceReader.ReadInt32(219864), 1, 0) = ResourceReader.ReadInt32(219868))
         If condition Then
-            TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._bankBranchTextBox))
+            TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCode))
         Else
-            condition = (If(_recordIndex = ResourceReader.ReadInt32(219872), 1, 0) = ResourceReader.ReadInt32(219876)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._bankRefTextBox)), "", ResourceReader.ReadInt32(219880) <> 0) = ResourceReader.ReadInt32(219884), 1, 0) = ResourceReader.ReadInt32(219888))
-            If condition Then TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._bankRefTextBox))
+            condition = (If(_recordIndex = ResourceReader.ReadInt32(219872), 1, 0) = ResourceReader.ReadInt32(219876)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCodeAlt)), "", ResourceReader.ReadInt32(219880) <> 0) = ResourceReader.ReadInt32(219884), 1, 0) = ResourceReader.ReadInt32(219888))
+            If condition Then TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCodeAlt))
         End If
 
         ' When this test fails, the logo checkbox is not consulted. The second logo name is tried,
         ' then LogoImageHolder.LogoImage.
-        condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
+        condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName))
         Dim flag As Boolean
         If condition Then
-            flag = BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail._showLogoCheckBox)
+            flag = BoolConverter.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
             If flag Then
-                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
+                InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(219892) <> 0)
                 AssetHolder2.Apply(picLogo)
             Else
@@ -137,52 +137,52 @@ Partial Public Class arReceiptA410
 
         ' With a legal form present, the company name is composed from the parts array; otherwise
         ' it is the plain name.
-        flag = (If(SlotHolder106.Invoke(RecordStore.Product.LegalForm, "", ResourceReader.ReadInt32(219944) <> 0) = ResourceReader.ReadInt32(219948), 1, 0) = ResourceReader.ReadInt32(219952))
+        flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.CompanyLegalForm, "", ResourceReader.ReadInt32(219944) <> 0) = ResourceReader.ReadInt32(219948), 1, 0) = ResourceReader.ReadInt32(219952))
         If flag Then
             ' The array length and every index are read from resources. Each index must fall below
             ' that length or the assignment throws IndexOutOfRangeException. Any slot not assigned
             ' stays Nothing.
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(219956))
             parts(ResourceReader.ReadInt32(219960)) = ""
-            parts(ResourceReader.ReadInt32(219964)) = SelfHolder042.Invoke(RecordStore.Product.CompanyName)
+            parts(ResourceReader.ReadInt32(219964)) = SelfHolder042.Invoke(RecordStore.Defaults.CompanyName)
             parts(ResourceReader.ReadInt32(219968)) = StringTable2.GetString(344)
-            parts(ResourceReader.ReadInt32(219972)) = RecordStore.Product.LegalForm
+            parts(ResourceReader.ReadInt32(219972)) = RecordStore.Defaults.CompanyLegalForm
             parts(ResourceReader.ReadInt32(219976)) = StringTable2.GetString(24774)
             ProtectedSelfHolder040.Apply(txtCompanyName, SharedHolder031.Invoke(parts))
         Else
-            ProtectedSelfHolder040.Apply(txtCompanyName, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Product.CompanyName)))
+            ProtectedSelfHolder040.Apply(txtCompanyName, DayHolder.Invoke("", SelfHolder042.Invoke(RecordStore.Defaults.CompanyName)))
         End If
 
         ' This stays empty when neither phone nor fax passes its test. Every address layout below
         ' still places it after the separator.
         phoneLine = String.Empty
-        flag = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(219980))
+        flag = (If(RecordStore.Defaults.IsArabic, 1, 0) = ResourceReader.ReadInt32(219980))
         If flag Then
             ' There are three cases: both numbers, phone only, or fax only, each with its own
             ' caption. The Arabic and non-Arabic captions differ.
-            condition = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(219984) <> 0) = ResourceReader.ReadInt32(219988), 1, 0) = ResourceReader.ReadInt32(219992)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(219996) <> 0) = ResourceReader.ReadInt32(220000), 1, 0) = ResourceReader.ReadInt32(220004))
+            condition = (If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(219984) <> 0) = ResourceReader.ReadInt32(219988), 1, 0) = ResourceReader.ReadInt32(219992)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(219996) <> 0) = ResourceReader.ReadInt32(220000), 1, 0) = ResourceReader.ReadInt32(220004))
             If condition Then
-                phoneLine = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Product.Phone, StringTable2.GetString(295725), RecordStore.Product.Fax)
+                phoneLine = SharedHolder138.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone, StringTable2.GetString(295725), RecordStore.Defaults.Fax)
             Else
-                flag = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220008) <> 0) = ResourceReader.ReadInt32(220012), 1, 0) = ResourceReader.ReadInt32(220016)) And (SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220020) <> 0) = ResourceReader.ReadInt32(220024))
+                flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220008) <> 0) = ResourceReader.ReadInt32(220012), 1, 0) = ResourceReader.ReadInt32(220016)) And (SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220020) <> 0) = ResourceReader.ReadInt32(220024))
                 If flag Then
-                    phoneLine = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Product.Phone)
+                    phoneLine = DayHolder.Invoke(StringTable2.GetString(295710), RecordStore.Defaults.Phone)
                 Else
-                    flag = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220028) <> 0) = ResourceReader.ReadInt32(220032)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220036) <> 0) = ResourceReader.ReadInt32(220040), 1, 0) = ResourceReader.ReadInt32(220044))
-                    If flag Then phoneLine = DayHolder.Invoke(StringTable2.GetString(295746), RecordStore.Product.Fax)
+                    flag = (SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220028) <> 0) = ResourceReader.ReadInt32(220032)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220036) <> 0) = ResourceReader.ReadInt32(220040), 1, 0) = ResourceReader.ReadInt32(220044))
+                    If flag Then phoneLine = DayHolder.Invoke(StringTable2.GetString(295746), RecordStore.Defaults.Fax)
                 End If
             End If
         Else
-            flag = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220048) <> 0) = ResourceReader.ReadInt32(220052), 1, 0) = ResourceReader.ReadInt32(220056)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220060) <> 0) = ResourceReader.ReadInt32(220064), 1, 0) = ResourceReader.ReadInt32(220068))
+            flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220048) <> 0) = ResourceReader.ReadInt32(220052), 1, 0) = ResourceReader.ReadInt32(220056)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220060) <> 0) = ResourceReader.ReadInt32(220064), 1, 0) = ResourceReader.ReadInt32(220068))
             If flag Then
-                phoneLine = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone, StringTable2.GetString(295780), RecordStore.Product.Fax)
+                phoneLine = SharedHolder138.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone, StringTable2.GetString(295780), RecordStore.Defaults.Fax)
             Else
-                flag = (If(SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220072) <> 0) = ResourceReader.ReadInt32(220076), 1, 0) = ResourceReader.ReadInt32(220080)) And (SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220084) <> 0) = ResourceReader.ReadInt32(220088))
+                flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220072) <> 0) = ResourceReader.ReadInt32(220076), 1, 0) = ResourceReader.ReadInt32(220080)) And (SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220084) <> 0) = ResourceReader.ReadInt32(220088))
                 If flag Then
-                    phoneLine = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Product.Phone)
+                    phoneLine = DayHolder.Invoke(StringTable2.GetString(295765), RecordStore.Defaults.Phone)
                 Else
-                    flag = (SlotHolder106.Invoke(RecordStore.Product.Phone, "", ResourceReader.ReadInt32(220092) <> 0) = ResourceReader.ReadInt32(220096)) And (If(SlotHolder106.Invoke(RecordStore.Product.Fax, "", ResourceReader.ReadInt32(220100) <> 0) = ResourceReader.ReadInt32(220104), 1, 0) = ResourceReader.ReadInt32(220108))
-                    If flag Then phoneLine = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Product.Fax)
+                    flag = (SlotHolder106.Invoke(RecordStore.Defaults.Phone, "", ResourceReader.ReadInt32(220092) <> 0) = ResourceReader.ReadInt32(220096)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Fax, "", ResourceReader.ReadInt32(220100) <> 0) = ResourceReader.ReadInt32(220104), 1, 0) = ResourceReader.ReadInt32(220108))
+                    If flag Then phoneLine = DayHolder.Invoke(StringTable2.GetString(295797), RecordStore.Defaults.Fax)
                 End If
             End If
         End If
@@ -190,47 +190,47 @@ Partial Public Class arReceiptA410
         ' This follows the phone line pattern: both values joined by the separator, or only the
         ' one that passes its test. If neither passes, it stays empty.
         webLine = String.Empty
-        flag = (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(220112) <> 0) = ResourceReader.ReadInt32(220116), 1, 0) = ResourceReader.ReadInt32(220120)) And (If(SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(220124) <> 0) = ResourceReader.ReadInt32(220128), 1, 0) = ResourceReader.ReadInt32(220132))
+        flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(220112) <> 0) = ResourceReader.ReadInt32(220116), 1, 0) = ResourceReader.ReadInt32(220120)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(220124) <> 0) = ResourceReader.ReadInt32(220128), 1, 0) = ResourceReader.ReadInt32(220132))
         If flag Then
-            webLine = SharedHolder138.Invoke("", RecordStore.Product.Email, StringTable2.GetString(130359), RecordStore.Product.Website)
+            webLine = SharedHolder138.Invoke("", RecordStore.Defaults.Email, StringTable2.GetString(130359), RecordStore.Defaults.Website)
         Else
-            flag = (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(220136) <> 0) = ResourceReader.ReadInt32(220140), 1, 0) = ResourceReader.ReadInt32(220144)) And (SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(220148) <> 0) = ResourceReader.ReadInt32(220152))
+            flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(220136) <> 0) = ResourceReader.ReadInt32(220140), 1, 0) = ResourceReader.ReadInt32(220144)) And (SlotHolder106.Invoke(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(220148) <> 0) = ResourceReader.ReadInt32(220152))
             If flag Then
-                webLine = DayHolder.Invoke("", RecordStore.Product.Email)
+                webLine = DayHolder.Invoke("", RecordStore.Defaults.Email)
             Else
-                flag = (SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(220156) <> 0) = ResourceReader.ReadInt32(220160)) And (If(SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(220164) <> 0) = ResourceReader.ReadInt32(220168), 1, 0) = ResourceReader.ReadInt32(220172))
-                If flag Then webLine = DayHolder.Invoke("", RecordStore.Product.Website)
+                flag = (SlotHolder106.Invoke(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(220156) <> 0) = ResourceReader.ReadInt32(220160)) And (If(SlotHolder106.Invoke(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(220164) <> 0) = ResourceReader.ReadInt32(220168), 1, 0) = ResourceReader.ReadInt32(220172))
+                If flag Then webLine = DayHolder.Invoke("", RecordStore.Defaults.Website)
             End If
         End If
 
         ' The Arabic layout has two forms, chosen by the zip code test; the other layout has a
         ' single fixed form. All three end with the separator and phoneLine.
-        flag = (If(RecordStore.Product.UseLocalLabels, 1, 0) = ResourceReader.ReadInt32(220176))
+        flag = (If(RecordStore.Defaults.IsArabic, 1, 0) = ResourceReader.ReadInt32(220176))
         If flag Then
-            condition = SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Product.PostalCode), StringTable2.GetString(109006), ResourceReader.ReadInt32(220180) <> 0) = ResourceReader.ReadInt32(220184)
+            condition = SlotHolder106.Invoke(SelfHolder042.Invoke(RecordStore.Defaults.ZipCode), StringTable2.GetString(109006), ResourceReader.ReadInt32(220180) <> 0) = ResourceReader.ReadInt32(220184)
             If condition Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(220188))
                 parts(ResourceReader.ReadInt32(220192)) = ""
-                parts(ResourceReader.ReadInt32(220196)) = RecordStore.Product.Address
+                parts(ResourceReader.ReadInt32(220196)) = RecordStore.Defaults.Address
                 parts(ResourceReader.ReadInt32(220200)) = StringTable2.GetString(69591)
-                parts(ResourceReader.ReadInt32(220204)) = SelfHolder042.Invoke(RecordStore.Product.City)
+                parts(ResourceReader.ReadInt32(220204)) = SelfHolder042.Invoke(RecordStore.Defaults.City)
                 parts(ResourceReader.ReadInt32(220208)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(220212)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(220212)) = SelfHolder042.Invoke(RecordStore.Defaults.ZipCode)
                 parts(ResourceReader.ReadInt32(220216)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(220220)) = SelfHolder042.Invoke(RecordStore.Product.Country)
+                parts(ResourceReader.ReadInt32(220220)) = SelfHolder042.Invoke(RecordStore.Defaults.Country)
                 parts(ResourceReader.ReadInt32(220224)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(220228)) = phoneLine
                 ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(parts))
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(220232))
                 parts(ResourceReader.ReadInt32(220236)) = ""
-                parts(ResourceReader.ReadInt32(220240)) = SelfHolder042.Invoke(RecordStore.Product.Address)
+                parts(ResourceReader.ReadInt32(220240)) = SelfHolder042.Invoke(RecordStore.Defaults.Address)
                 parts(ResourceReader.ReadInt32(220244)) = StringTable2.GetString(69574)
-                parts(ResourceReader.ReadInt32(220248)) = SelfHolder042.Invoke(RecordStore.Product.City)
+                parts(ResourceReader.ReadInt32(220248)) = SelfHolder042.Invoke(RecordStore.Defaults.City)
                 parts(ResourceReader.ReadInt32(220252)) = StringTable2.GetString(69581)
-                parts(ResourceReader.ReadInt32(220256)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
+                parts(ResourceReader.ReadInt32(220256)) = SelfHolder042.Invoke(RecordStore.Defaults.ZipCode)
                 parts(ResourceReader.ReadInt32(220260)) = StringTable2.GetString(69588)
-                parts(ResourceReader.ReadInt32(220264)) = SelfHolder042.Invoke(RecordStore.Product.Country)
+                parts(ResourceReader.ReadInt32(220264)) = SelfHolder042.Invoke(RecordStore.Defaults.Country)
                 parts(ResourceReader.ReadInt32(220268)) = StringTable2.GetString(130359)
                 parts(ResourceReader.ReadInt32(220272)) = phoneLine
                 ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(parts))
@@ -238,23 +238,23 @@ Partial Public Class arReceiptA410
         Else
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(220276))
             parts(ResourceReader.ReadInt32(220280)) = ""
-            parts(ResourceReader.ReadInt32(220284)) = RecordStore.Product.Address
+            parts(ResourceReader.ReadInt32(220284)) = RecordStore.Defaults.Address
             parts(ResourceReader.ReadInt32(220288)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(220292)) = SelfHolder042.Invoke(RecordStore.Product.City)
+            parts(ResourceReader.ReadInt32(220292)) = SelfHolder042.Invoke(RecordStore.Defaults.City)
             parts(ResourceReader.ReadInt32(220296)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(220300)) = SelfHolder042.Invoke(RecordStore.Product.PostalCode)
+            parts(ResourceReader.ReadInt32(220300)) = SelfHolder042.Invoke(RecordStore.Defaults.ZipCode)
             parts(ResourceReader.ReadInt32(220304)) = StringTable2.GetString(69588)
-            parts(ResourceReader.ReadInt32(220308)) = SelfHolder042.Invoke(RecordStore.Product.Country)
+            parts(ResourceReader.ReadInt32(220308)) = SelfHolder042.Invoke(RecordStore.Defaults.Country)
             parts(ResourceReader.ReadInt32(220312)) = StringTable2.GetString(130359)
             parts(ResourceReader.ReadInt32(220316)) = phoneLine
             ProtectedSelfHolder040.Apply(txtAddress, SharedHolder031.Invoke(parts))
         End If
 
-        flag = (If(SlotHolder106.Invoke(RecordStore.Product.Email, "", ResourceReader.ReadInt32(220320) <> 0) = ResourceReader.ReadInt32(220324), 1, 0) = ResourceReader.ReadInt32(220328)) Or (If(SlotHolder106.Invoke(RecordStore.Product.Website, "", ResourceReader.ReadInt32(220332) <> 0) = ResourceReader.ReadInt32(220336), 1, 0) = ResourceReader.ReadInt32(220340))
+        flag = (If(SlotHolder106.Invoke(RecordStore.Defaults.Email, "", ResourceReader.ReadInt32(220320) <> 0) = ResourceReader.ReadInt32(220324), 1, 0) = ResourceReader.ReadInt32(220328)) Or (If(SlotHolder106.Invoke(RecordStore.Defaults.Website, "", ResourceReader.ReadInt32(220332) <> 0) = ResourceReader.ReadInt32(220336), 1, 0) = ResourceReader.ReadInt32(220340))
         ' This reads back the text just written to txtAddress and appends the separator and
         ' webLine. It must stay after the address is built.
         If flag Then ProtectedSelfHolder040.Apply(txtAddress, InstanceHolder095.Invoke(TextConverter.Apply(txtAddress), StringTable2.GetString(130359), webLine))
-        ProtectedSelfHolder040.Apply(txtCompanyFooter, DayHolder.Invoke("", RecordStore.Product.FooterText))
+        ProtectedSelfHolder040.Apply(txtCompanyFooter, DayHolder.Invoke("", RecordStore.Defaults.Footer))
 
         ' The form is read once here, so every client, amount and date field below comes from the
         ' same instance.
@@ -262,8 +262,8 @@ Partial Public Class arReceiptA410
         ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
         ' The copy field gets the same client text through a different setter. Its visibility is
         ' decided later by chkShowClientCopy, so its text is set even when it ends up hidden.
-        ClosingHolder.Apply(txtClientCopy, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
-        ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._referenceDocTextBox)))
+        ClosingHolder.Apply(txtClientCopy, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
+        ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtReference)))
 
         ' The field is cleared explicitly when the test fails, so no earlier client address stays
         ' on the line.
@@ -275,21 +275,21 @@ Partial Public Class arReceiptA410
         End If
 
         ProtectedSelfHolder040.Apply(txtCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerAmphurTextBox))))
-        ProtectedSelfHolder040.Apply(txtPhone, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm._telephoneTextBox))))
-        ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", Holder045.Apply(invoiceForm._vatTextBox)))
+        ProtectedSelfHolder040.Apply(txtPhone, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtPhone))))
+        ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtVat)))
 
         ' The test is on the client city, but the text comes from the address box. When the test
         ' fails, txtAddressDetail is not cleared.
         flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm._customerAmphurTextBox), ResourceReader.ReadInt32(220352), ResourceReader.ReadInt32(220356) <> 0)
-        If flag Then ProtectedSelfHolder040.Apply(txtAddressDetail, Holder045.Apply(invoiceForm._addressTextBox))
+        If flag Then ProtectedSelfHolder040.Apply(txtAddressDetail, Holder045.Apply(invoiceForm.txtAddress))
 
-        ProtectedSelfHolder040.Apply(txtAmount, DayHolder.Invoke("", Holder045.Apply(invoiceForm._grandTotalTextBox)))
-        ProtectedSelfHolder040.Apply(txtAmountInWords, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtAmountInWords)))
+        ProtectedSelfHolder040.Apply(txtAmount, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTotal)))
+        ProtectedSelfHolder040.Apply(txtAmountInWords, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTotalInWords)))
         ' The issue date passes through extra conversions before formatting, while the due date is
         ' formatted directly. Each uses its own DateFormat value.
-        ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm._dateInvoicePicker)))), CType(ResourceReader.ReadInt32(220360), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm._dateDuePicker), CType(ResourceReader.ReadInt32(220364), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(invoiceForm._remarkTextBox)))
+        ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDate)))), CType(ResourceReader.ReadInt32(220360), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate), CType(ResourceReader.ReadInt32(220364), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtNotes)))
 
         flag = BoolConverter.Apply(invoiceForm.chkShowClientCopy)
         If flag Then
@@ -300,7 +300,7 @@ Partial Public Class arReceiptA410
 
         ' For each date, the value box and its label are switched in the same branch, each from
         ' its own resource slot.
-        flag = BoolConverter.Apply(invoiceForm._dateInvoiceCheckBox)
+        flag = BoolConverter.Apply(invoiceForm.chkShowDate)
         If flag Then
             Holder009.Apply(txtDate, ResourceReader.ReadInt32(220376) <> 0)
             Holder009.Apply(lblDate, ResourceReader.ReadInt32(220380) <> 0)
@@ -309,7 +309,7 @@ Partial Public Class arReceiptA410
             Holder009.Apply(lblDate, ResourceReader.ReadInt32(220388) <> 0)
         End If
 
-        flag = BoolConverter.Apply(invoiceForm._dateDueCheckBox)
+        flag = BoolConverter.Apply(invoiceForm.chkShowDueDate)
         If flag Then
             Holder009.Apply(txtDueDate, ResourceReader.ReadInt32(220392) <> 0)
             Holder009.Apply(lblDueDate, ResourceReader.ReadInt32(220396) <> 0)

@@ -131,7 +131,7 @@ Partial Public Class arReceiptA410
   ''' already exists. Profile and CurrentLanguage must already be set, or construction throws a
   ''' NullReferenceException.
   ''' </summary>
-  Dim _layoutId As Integer = Global.Support.ReportContext.ActiveDocument.currentUser.UserProfile.CurrentLanguage.LanguageID
+  Dim _layoutId As Integer = WSUser.UserProfile.CurrentLanguage.LanguageID
 
   ''' <summary>
   ''' MyBase.New() must stay first. Field initializers such as _layoutId run right after it. Until
