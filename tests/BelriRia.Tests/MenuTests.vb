@@ -1,0 +1,35 @@
+Imports System.Windows.Forms
+Imports Support
+
+''' <summary>
+''' frmMain's ribbon: a click on a button reaches its menu handler, which opens the window inside the
+''' main window.
+''' </summary>
+Public Class MenuTests
+    <Fact>
+    Public Sub TheCustomerButtonOpensTheCustomerWindowAsAChildOfTheMainWindow()
+        ' The customer window's Load reads hidden strings and raises an error; a message loop's
+        ' handler reports it and the window stays open.
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+        AddHandler Application.ThreadException, onError
+        Dim main As New BelriRia.frmMain()
+        Try
+            main.Show()
+            ' The ribbon bar shows its buttons on a tool strip; a click on the customer button's view
+            ' is the user's click.
+            Dim strip As ToolStrip = main.RibbonBar1.Controls.OfType(Of ToolStrip)().First()
+            Dim button As ToolStripItem = strip.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = main.itemCustomer.Text)
+            button.PerformClick()
+
+            Dim customer As BelriRia.frmCustomer = Application.OpenForms.OfType(Of BelriRia.frmCustomer)().Single()
+            Assert.Same(main, customer.MdiParent)
+            Assert.Contains(customer, main.MdiChildren)
+            Assert.Equal(DockStyle.Fill, customer.Dock)
+        Finally
+            AppFlags.CloseCheck = True
+            main.Close()
+            AppFlags.CloseCheck = False
+            RemoveHandler Application.ThreadException, onError
+        End Try
+    End Sub
+End Class
