@@ -167,9 +167,9 @@ Partial Public Class frmCompanySetup
         ' -1 and goes through the same subtraction.
         Select Case cmbDateFormat.SelectedIndex - ResourceReader.ReadInt32(33284)
             Case 0, 1
-                txtNFSDateFiscalYear.Enabled = CBool(ResourceReader.ReadInt32(33288))
+                chkNFSDateFiscalYear.Enabled = CBool(ResourceReader.ReadInt32(33288))
             Case Else
-                txtNFSDateFiscalYear.Enabled = CBool(ResourceReader.ReadInt32(33292))
+                chkNFSDateFiscalYear.Enabled = CBool(ResourceReader.ReadInt32(33292))
         End Select
     End Sub
 

@@ -13,7 +13,7 @@ Partial Public Class frmCompanySetup
     ''' <summary>
     ''' Form-level shortcuts: F10 saves and F12 closes; every other key passes through untouched.
     ''' </summary>
-    Private Sub HandleFormKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleFormKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case System.Windows.Forms.Keys.F10
                 ' The key event arguments go in as the save arguments, so OnSaveClicked must

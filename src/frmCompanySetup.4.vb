@@ -1,7 +1,7 @@
 Partial Public Class frmCompanySetup
     Inherits System.Windows.Forms.Form
 
-    Private Sub LoadSetupForm(sender As Object, e As EventArgs)
+    Private Sub LoadSetupForm(sender As Object, e As EventArgs) Handles MyBase.Load
         dgv.Font = New Font(App_TahomaFont, 9)
 
         ' Each option list holds "No" at index 0 and "Yes" at index 1.

@@ -69,7 +69,7 @@ Partial Public Class frmCompanySetup
     Return strDate
   End Function
 
-  Private Sub OnSaveClicked(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub OnSaveClicked(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
 
     ' Rejects an empty name and one that is entirely numeric, such as "123".
     If txtCompanyName.Text = "" Or IsNumeric(txtCompanyName.Text) Or Len(txtCompanyName.Text) = 0 Then
