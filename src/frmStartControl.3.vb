@@ -124,7 +124,7 @@ Partial Public Class frmStartControl
         End Try
     End Sub
 
-    Private Sub ShowCustomerForm(sender As Object, e As EventArgs)
+    Private Sub ShowCustomerForm(sender As Object, e As EventArgs) Handles TileCustomer.Click
         AppFlags.IsNavigating = ResourceReader.ReadInt32(134400) <> 0
         ' An already open customer screen is reused and only docked again. AboutBox and
         ' HotelHolder run only for a new instance.
@@ -142,7 +142,7 @@ Partial Public Class frmStartControl
         End If
     End Sub
 
-    Private Sub ShowEmployeeForm(sender As Object, e As EventArgs)
+    Private Sub ShowEmployeeForm(sender As Object, e As EventArgs) Handles TileEmployee.Click
         AppFlags.IsNavigating = ResourceReader.ReadInt32(134412) <> 0
         ' Same reuse-or-create steps as the customer screen, for the employee screen.
         If ReminderQueue.Run().OfType(Of frmEmployee)().Any() Then
@@ -159,7 +159,7 @@ Partial Public Class frmStartControl
         End If
     End Sub
 
-    Private Sub ShowProductForm(sender As Object, e As EventArgs)
+    Private Sub ShowProductForm(sender As Object, e As EventArgs) Handles TileProduct.Click
         AppFlags.IsNavigating = ResourceReader.ReadInt32(134424) <> 0
         ' Same reuse-or-create steps as the customer screen, for the product screen.
         If ReminderQueue.Run().OfType(Of frmProduct)().Any() Then
@@ -176,7 +176,7 @@ Partial Public Class frmStartControl
         End If
     End Sub
 
-    Private Sub ShowInvoiceForm(sender As Object, e As EventArgs)
+    Private Sub ShowInvoiceForm(sender As Object, e As EventArgs) Handles TileInvoice.Click
         Dim invoiceDetail As frmInvoiceDetail
         Dim invoiceMain, newInvoiceMain As frmInvoiceMain
         ' The detail screen is checked before the main invoice screen, so an open detail screen

@@ -2,7 +2,7 @@ Partial Public Class frmStartControl
     Inherits Form
 
 #Region "Shortcut Key "
-    Private Sub OpenQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TileQuotation.Click
 
         ' An open detail window takes precedence over the main window. Only when neither is open
         ' is the main window attached to MDI and shown.
@@ -30,7 +30,7 @@ Partial Public Class frmStartControl
         End If
     End Sub
 
-    Private Sub ShowQuotationDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowQuotationDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TileQuoToInv.Click
         Dim iResult As DialogResult
         ' ShowDialog blocks until the dialog is closed.
         iResult = frmQuotationToInvoice.ShowDialog()
@@ -80,7 +80,7 @@ Partial Public Class frmStartControl
         End If
     End Sub
 
-    Private Sub ShowInvoiceDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowInvoiceDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TileCashToInvoice.Click
         Dim iResult As DialogResult
         iResult = frmCashToInvoice.ShowDialog()
 

@@ -17,6 +17,13 @@ Partial Public Class frmStartControl
         Me.tileReports = New DevComponents.DotNetBar.Metro.MetroTileItem()
         Me.tileHelp = New DevComponents.DotNetBar.Metro.MetroTileItem()
         Me.tileAbout = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileCustomer = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileEmployee = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileProduct = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileInvoice = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileQuotation = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileQuoToInv = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileCashToInvoice = New DevComponents.DotNetBar.Metro.MetroTileItem()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.slidePanel2 = New DevComponents.DotNetBar.Controls.SlidePanel()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
@@ -77,6 +84,7 @@ Partial Public Class frmStartControl
         Me.itemContainer1.Name = "itemContainer1"
         Me.itemContainer1.ResizeItemsToFit = False
         Me.itemContainer1.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.tileSales, Me.tilePurchases, Me.tileStockManagement, Me.tileConfiguration, Me.tileReports, Me.tileHelp, Me.tileAbout})
+        Me.itemContainer1.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.TileCustomer, Me.TileEmployee, Me.TileProduct, Me.TileInvoice, Me.TileQuotation, Me.TileQuoToInv, Me.TileCashToInvoice})
         Me.itemContainer1.TitleMouseOverStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.itemContainer1.TitleStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         '
@@ -216,6 +224,69 @@ Partial Public Class frmStartControl
         Me.tileAbout.TileStyle.PaddingTop = 4
         Me.tileAbout.TileStyle.TextColor = System.Drawing.Color.White
         Me.tileAbout.TitleText = ""
+        '
+        'TileCustomer
+        '
+        Me.TileCustomer.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileCustomer.Name = "TileCustomer"
+        Me.TileCustomer.Text = "CUSTOMER"
+        Me.TileCustomer.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileCustomer.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileCustomer.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileEmployee
+        '
+        Me.TileEmployee.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileEmployee.Name = "TileEmployee"
+        Me.TileEmployee.Text = "EMPLOYEE"
+        Me.TileEmployee.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileEmployee.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileEmployee.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileProduct
+        '
+        Me.TileProduct.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileProduct.Name = "TileProduct"
+        Me.TileProduct.Text = "PRODUCT"
+        Me.TileProduct.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileProduct.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileProduct.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileInvoice
+        '
+        Me.TileInvoice.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileInvoice.Name = "TileInvoice"
+        Me.TileInvoice.Text = "INVOICE"
+        Me.TileInvoice.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileInvoice.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileInvoice.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileQuotation
+        '
+        Me.TileQuotation.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileQuotation.Name = "TileQuotation"
+        Me.TileQuotation.Text = "QUOTATION"
+        Me.TileQuotation.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileQuotation.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileQuotation.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileQuoToInv
+        '
+        Me.TileQuoToInv.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileQuoToInv.Name = "TileQuoToInv"
+        Me.TileQuoToInv.Text = "QUOTATION TO INVOICE"
+        Me.TileQuoToInv.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileQuoToInv.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileQuoToInv.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileCashToInvoice
+        '
+        Me.TileCashToInvoice.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileCashToInvoice.Name = "TileCashToInvoice"
+        Me.TileCashToInvoice.Text = "CASH TO INVOICE"
+        Me.TileCashToInvoice.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileCashToInvoice.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileCashToInvoice.TileStyle.TextColor = System.Drawing.Color.White
         '
         'Timer1
         '
