@@ -6,6 +6,10 @@ Imports Support
 ''' DatabaseModule.Command or Adapter, so one taken from there earlier is no longer current.
 ''' </summary>
 Public Class clsDataBase
+    ''' <summary>DataSetBound under the name the cash list's bill browse calls it by.</summary>
+    Public Function SearchByDateBill_WithOBJ(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
+        Return DataSetBound(Sql, strTable, DGV)
+    End Function
     Public Function DataSetBound(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
 
         Try

@@ -82,7 +82,7 @@ Partial Public Class frmCashMain
         ' The count text changes width, so the period label is moved to stay 10 pixels to its
         ' right.
         lblPeriod.Left = lblRecordCount.Left + lblRecordCount.Width + 10
-        GrdList.OptionsBehavior.Editable = False
+        GridCashSOS.OptionsBehavior.Editable = False
         btnPrint.Enabled = True
 
         Return _cashTable
@@ -99,7 +99,7 @@ Partial Public Class frmCashMain
     Private Sub GridCashSOS_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GrdList.DoubleClick
         Dim hitInfo As GridHitInfo
         Dim view As GridView
-        If TryCast(GrdData.MainView, GridView).RowCount = 0 Then
+        If TryCast(CTRLGridCashSales.MainView, GridView).RowCount = 0 Then
         Else
             '******************************** Get the cell that was selected **************************************************
             view = TryCast(sender, GridView)
@@ -111,14 +111,14 @@ Partial Public Class frmCashMain
 
             Try
                 ' _lastRecordCount holds the focused row's OrderID, not a count.
-                _lastRecordCount = CLng(GrdList.GetRowCellValue(GrdList.FocusedRowHandle, GrdList.Columns("OrderID")))
+                _lastRecordCount = CLng(GridCashSOS.GetRowCellValue(GridCashSOS.FocusedRowHandle, GridCashSOS.Columns("OrderID")))
                 ' Zero or negative ids open nothing.
                 If IsNothing(_lastRecordCount) Or (_lastRecordCount > 0) = False Then
                     Exit Sub
                 End If
 
                 DatabaseModule.IsExported = True
-                If TryCast(GrdData.MainView, GridView).RowCount = 0 Then
+                If TryCast(CTRLGridCashSales.MainView, GridView).RowCount = 0 Then
                     Exit Sub
                 End If
 

@@ -24,12 +24,12 @@ Partial Public Class frmCashMain
         Dim sql As String
         Dim cmd As OleDbCommand
         Dim parts As String()
-        If PanelRegistry.Invoke(GrdList) = ResourceReader.ReadInt32(16332) Then Exit Sub
+        If PanelRegistry.Invoke(CashGridView) = ResourceReader.ReadInt32(16332) Then Exit Sub
         If AppFlags.IsQuietMode Then
             SelfHolder112.Apply(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(16336), MessageBoxButtons), CType(ResourceReader.ReadInt32(16340), MessageBoxIcon))
             Exit Sub
         End If
-        Dim liste As Integer() = ProtectedSelfHolder115.Invoke(GrdList)
+        Dim liste As Integer() = ProtectedSelfHolder115.Invoke(CashGridView)
         If CInt(Int32ArrayMeter.GetInt32Count(liste)) > ResourceReader.ReadInt32(16344) Then
             Dim rep As Byte = CByte(SharedHolder117.Apply(StringTable2.GetString(34148), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(16348), MessageBoxButtons), CType(ResourceReader.ReadInt32(16352), MessageBoxIcon), CType(ResourceReader.ReadInt32(16356), MessageBoxDefaultButton)))
             If rep = ResourceReader.ReadInt32(16360) Then Exit Sub
@@ -37,14 +37,14 @@ Partial Public Class frmCashMain
         ' SM counts the sales whose pre-check at 47 fails; after the loop it decides whether a
         ' report is shown.
         SM = ResourceReader.ReadInt32(16364)
-        ProtectedSelfHolder020.Invoke(GrdList)
+        ProtectedSelfHolder020.Invoke(CashGridView)
 
         For idx As Integer = CInt(Int32ArrayMeter.GetInt32Count(liste)) - ResourceReader.ReadInt32(16368) To ResourceReader.ReadInt32(16428) Step ResourceReader.ReadInt32(16424)
             ' This per-row check can leave the whole method mid-loop. Remaining rows stay
             ' untouched, and neither the closing grid call nor the failure report runs.
-            If Holder23.Apply(SelfHolder134.Invoke(CriteriaBuilder.Invoke(GrdList, ProtectedSelfHolder041.Invoke(GrdList), CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
+            If Holder23.Apply(SelfHolder134.Invoke(CriteriaBuilder.Invoke(CashGridView, ProtectedSelfHolder041.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
             rowHandle = liste(idx)
-            If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) = ResourceReader.ReadInt32(16380) Then recordId = ExpiryMonitor.Apply(Holder067.Invoke(GrdList, rowHandle, StringTable2.GetString(27322)))
+            If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) = ResourceReader.ReadInt32(16380) Then recordId = ExpiryMonitor.Apply(Holder067.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
             sql = InstanceHolder095.Apply(StringTable2.GetString(34316), SlotHolder009.Apply(recordId), StringTable2.GetString(34710))
             If ProtectedSelfHolder081.Invoke(_dataBase, sql) = ResourceReader.ReadInt32(16384) Then
                 DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(32243), SlotHolder009.Apply(recordId))
@@ -78,15 +78,15 @@ Partial Public Class frmCashMain
                 End If
                 ' The grid row goes only after its database statements have run, and the count
                 ' label is then rebuilt from the grid.
-                BarcodeLabels.Invoke(GrdList, rowHandle)
-                ModuleHolder.Invoke(lblRecordCount, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(PanelRegistry.Invoke(GrdList)), StringTable2.GetString(29550)))
-                ' This reads lblRecordCount's measures, so it must follow the text update above.
-                AddressHolder.Invoke(CountSuffixLabel, CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(16416))
+                BarcodeLabels.Invoke(CashGridView, rowHandle)
+                ModuleHolder.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(PanelRegistry.Invoke(CashGridView)), StringTable2.GetString(29550)))
+                ' This reads CountLabel's measures, so it must follow the text update above.
+                AddressHolder.Invoke(CountSuffixLabel, CompanyHolder.Invoke(CountLabel) + InstanceHolder021.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
             Else
                 SM = SM + ResourceReader.ReadInt32(16420)
             End If
         Next
-        SessionTimer.Invoke(GrdList)
+        SessionTimer.Invoke(CashGridView)
         If SM > ResourceReader.ReadInt32(16432) Then
             SelfHolder112.Apply(StringTable2.GetString(34773), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(16436), MessageBoxButtons), CType(ResourceReader.ReadInt32(16440), MessageBoxIcon))
         End If

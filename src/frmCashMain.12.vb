@@ -13,18 +13,18 @@ Partial Public Class frmCashMain
     ''' </summary>
     Sub SearchByDate()
         Dim num As Long
-        DatabaseModule.SqlText = "SELECT * FROM PartyMst with(nolock) Inner Join BillMst with(nolock) ON BillMst.ACID = PartyMst.ACID WHERE BILLMST.SBillCreate = " & CStr(RecordStore.Product.PBrowseFlag) & " AND BillMst.PBillDate >= '" & StringDateHelpers.FormatDateLong(dtp_FromDate.Value) & "' AND BillMst.PBillDate <= '" & StringDateHelpers.FormatDateLong(dtp_ToDate.Value) & "' ORDER BY BillMst.PBillNO"
+        DatabaseModule.SqlText = "SELECT * FROM PartyMst with(nolock) Inner Join BillMst with(nolock) ON BillMst.ACID = PartyMst.ACID WHERE BILLMST.SBillCreate = " & CStr(RecordStore.Product.PBrowseFlag) & " AND BillMst.PBillDate >= '" & StringDateHelpers.FormatDateLong(dtpFromDate.Value) & "' AND BillMst.PBillDate <= '" & StringDateHelpers.FormatDateLong(dtpToDate.Value) & "' ORDER BY BillMst.PBillNO"
         Try
             ' Old columns and data are dropped first so the new result set builds its own columns
             ' rather than mixing with the last search.
-            GrdList.Columns.Clear()
-            GrdData.DataSource = Nothing
-            ConfigureCashGrid()
+            View_BillBrowse.Columns.Clear()
+            grid_BillBrowse.DataSource = Nothing
+            ConfigureGridColumns()
             ' The connection is opened only when it is Closed. Any other state is left as it is.
             If DatabaseModule.Connection.State = ConnectionState.Closed Then
                 DatabaseModule.Connection.Open()
             End If
-            num = Me._dataBase.DataSetBound(DatabaseModule.SqlText, "BillMst", GrdData)
+            num = Me._dataBase.SearchByDateBill_WithOBJ(DatabaseModule.SqlText, "BillMst", grid_BillBrowse)
             If num <> 0 Then
                 ' For example, num = 1234 shows "Total 1,234 Record(s) Found".
                 lblRecordCount.Text = "Total " & Format(num, "#,##0") & " Record(s) Found"
@@ -34,7 +34,7 @@ Partial Public Class frmCashMain
             ' This runs after the count text is set, so the info label sits 10 pixels past the
             ' count label's current width.
             lblSearchInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 10
-            With Me.GrdList
+            With Me.View_BillBrowse
                 ' Columns are picked by position, so they follow the query's column order. A
                 ' result with fewer than eleven columns throws and goes to the message box.
                 .Columns(0).Caption = "Bill No"
@@ -62,13 +62,13 @@ Partial Public Class frmCashMain
                 .Columns(10).AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
                 .Columns(10).AppearanceHeader.TextOptions.HAlignment = HorzAlignment.Far
                 Me.Refresh()
-                With DirectCast(Me.GrdData.MainView, GridView)
+                With DirectCast(Me.grid_BillBrowse.MainView, GridView)
                     .OptionsBehavior.Editable = False
                     .OptionsView.ShowGroupPanel = False
                     .OptionsCustomization.AllowGroup = False
                     .OptionsCustomization.AllowFilter = True
                 End With
-                With Me.GrdList
+                With Me.View_BillBrowse
                     .RowHeight = 22
                     .ColumnPanelRowHeight = 30
                     .OptionsView.ColumnAutoWidth = False
@@ -82,7 +82,7 @@ Partial Public Class frmCashMain
                     .OptionsView.ShowFooter = True
                     .OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
                 End With
-                Me.GrdList.OptionsSelection.EnableAppearanceFocusedCell = False
+                Me.View_BillBrowse.OptionsSelection.EnableAppearanceFocusedCell = False
                 ' This is skipped when any earlier step throws.
                 btnPrint.Enabled = True
             End With

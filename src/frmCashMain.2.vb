@@ -8,8 +8,8 @@ Partial Public Class frmCashMain
 #End Region
     Private Sub FormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If DatabaseModule.IsLocked Then
-            GridBinder.Attach(GrdData, LoadCashTable(ResourceReader.ReadInt32(14516) <> 0, DatabaseModule.LongValue))
-            ConfigureCashGrid()
+            GridBinder.Attach(GridCash, LoadCashItems(ResourceReader.ReadInt32(14516) <> 0, DatabaseModule.LongValue))
+            ConfigureGridColumns()
             LayoutSaver.Attach(Me)
         End If
         DatabaseModule.LongValue = ResourceReader.ReadInt32(14520)
@@ -69,7 +69,7 @@ Partial Public Class frmCashMain
         AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(TxtSearch) + InstanceHolder021.Attach(TxtSearch) + ResourceReader.ReadInt32(14596))
         Holder043.Attach(TxtProduct)
         ' FormLoad also calls this when IsLocked is set.
-        ConfigureCashGrid()
+        ConfigureGridColumns()
         DiscountRule.Attach(LabelX1, YearEndHolder.Apply())
     End Sub
 

@@ -8,52 +8,52 @@ Partial Public Class frmCashMain
     Inherits Form
 
     ''' <summary>
-    ''' Rebuilds the columns of GrdList from empty and applies its view options, then sets the
-    ''' options of GrdData's main view. Every setting comes from ResourceReader by offset and every
+    ''' Rebuilds the columns of dtlGrdView from empty and applies its view options, then sets the
+    ''' options of cashGrd's main view. Every setting comes from ResourceReader by offset and every
     ''' text from StringTable2.
     ''' </summary>
     Private Sub ConfigureCashGrid()
 
         ' Any nonzero integer turns multi-select on and only zero turns it off. The same rule
         ' holds for every Boolean read below.
-        GrdList.OptionsSelection.MultiSelect = ResourceReader.ReadInt32(14832) <> 0
+        dtlGrdView.OptionsSelection.MultiSelect = ResourceReader.ReadInt32(14832) <> 0
         ' The raw integer is cast straight to the enum with no range check, so a value outside the
         ' enum is still assigned.
-        GrdList.OptionsSelection.MultiSelectMode = CType(ResourceReader.ReadInt32(14836), GridMultiSelectMode)
-        GrdList.OptionsSelection.ShowCheckBoxSelectorInColumnHeader = CType(ResourceReader.ReadInt32(14840), DefaultBoolean)
+        dtlGrdView.OptionsSelection.MultiSelectMode = CType(ResourceReader.ReadInt32(14836), GridMultiSelectMode)
+        dtlGrdView.OptionsSelection.ShowCheckBoxSelectorInColumnHeader = CType(ResourceReader.ReadInt32(14840), DefaultBoolean)
 
         Dim col As GridColumn = New GridColumn
 
         ' Clearing first lets a second call rebuild the grid instead of adding a second set of
         ' columns.
-        GrdList.Columns.Clear()
+        dtlGrdView.Columns.Clear()
 
         ' AddField returns the new column, and the lines below configure that column through col.
-        col = GrdList.Columns.AddField(StringTable2.GetString(27322))
+        col = dtlGrdView.Columns.AddField(StringTable2.GetString(27322))
         col.Caption = StringTable2.GetString(27322)
         col.UnboundType = CType(ResourceReader.ReadInt32(14844), UnboundColumnType)
-        GrdList.Columns.Add(col)
+        dtlGrdView.Columns.Add(col)
         col.Visible = ResourceReader.ReadInt32(14848) <> 0
 
-        col = GrdList.Columns.AddField(StringTable2.GetString(17092))
+        col = dtlGrdView.Columns.AddField(StringTable2.GetString(17092))
         col.Name = StringTable2.GetString(17092)
         col.Caption = StringTable2.GetString(27379)
         col.UnboundType = CType(ResourceReader.ReadInt32(14852), UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(14856) <> 0
 
-        col = GrdList.Columns.AddField(StringTable2.GetString(27406))
+        col = dtlGrdView.Columns.AddField(StringTable2.GetString(27406))
         col.Name = StringTable2.GetString(27406)
         col.Caption = StringTable2.GetString(27431)
         col.UnboundType = CType(ResourceReader.ReadInt32(14860), UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(14864) <> 0
 
-        col = GrdList.Columns.AddField(StringTable2.GetString(9004))
+        col = dtlGrdView.Columns.AddField(StringTable2.GetString(9004))
         col.Caption = StringTable2.GetString(9004)
         col.Caption = StringTable2.GetString(9357)
         col.UnboundType = CType(ResourceReader.ReadInt32(14868), UnboundColumnType)
         col.Visible = ResourceReader.ReadInt32(14872) <> 0
 
-        col = GrdList.Columns.AddField(StringTable2.GetString(9027))
+        col = dtlGrdView.Columns.AddField(StringTable2.GetString(9027))
         Dim cashView As GridView
         With col
             .Caption = StringTable2.GetString(27638)
@@ -64,11 +64,11 @@ Partial Public Class frmCashMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(14884), HorzAlignment)
             .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(14888), HorzAlignment)
-            GrdList.Columns.Add(col)
+            dtlGrdView.Columns.Add(col)
             col.Visible = ResourceReader.ReadInt32(14892) <> 0
         End With
 
-        col = GrdList.Columns.AddField(StringTable2.GetString(18436))
+        col = dtlGrdView.Columns.AddField(StringTable2.GetString(18436))
         With col
             .Caption = StringTable2.GetString(18567)
             .UnboundType = CType(ResourceReader.ReadInt32(14896), UnboundColumnType)
@@ -76,11 +76,11 @@ Partial Public Class frmCashMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(14904), HorzAlignment)
             .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(14908), HorzAlignment)
-            GrdList.Columns.Add(col)
+            dtlGrdView.Columns.Add(col)
             col.Visible = ResourceReader.ReadInt32(14912) <> 0
         End With
 
-        col = GrdList.Columns.AddField(StringTable2.GetString(27700))
+        col = dtlGrdView.Columns.AddField(StringTable2.GetString(27700))
         With col
             .Caption = StringTable2.GetString(13209)
             .UnboundType = CType(ResourceReader.ReadInt32(14916), UnboundColumnType)
@@ -93,15 +93,15 @@ Partial Public Class frmCashMain
             col.Visible = ResourceReader.ReadInt32(14932) <> 0
         End With
 
-        col = GrdList.Columns.AddField(StringTable2.GetString(17178))
+        col = dtlGrdView.Columns.AddField(StringTable2.GetString(17178))
         col.Caption = StringTable2.GetString(12823)
         col.UnboundType = CType(ResourceReader.ReadInt32(14936), UnboundColumnType)
         col.AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(14940), HorzAlignment)
         col.AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(14944), HorzAlignment)
         col.Visible = ResourceReader.ReadInt32(14948) <> 0
 
-        ' DirectCast throws InvalidCastException if GrdData.MainView is not a GridView.
-        cashView = DirectCast(GrdData.MainView, GridView)
+        ' DirectCast throws InvalidCastException if cashGrd.MainView is not a GridView.
+        cashView = DirectCast(cashGrd.MainView, GridView)
         With cashView
             .OptionsBehavior.Editable = ResourceReader.ReadInt32(14952) <> 0
             .OptionsView.ShowGroupPanel = ResourceReader.ReadInt32(14956) <> 0
@@ -109,7 +109,7 @@ Partial Public Class frmCashMain
             .OptionsCustomization.AllowSort = ResourceReader.ReadInt32(14964) <> 0
         End With
 
-        With GrdList
+        With dtlGrdView
             ' Each Font is built from the same family name. The Font constructor throws
             ' ArgumentException if the size read is zero or negative.
             .Appearance.HeaderPanel.Font = New Font(StringTable2.GetString(538), ResourceReader.ReadSingle(14968), CType(ResourceReader.ReadInt32(14972), FontStyle))

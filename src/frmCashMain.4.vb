@@ -42,11 +42,11 @@ Partial Class frmCashMain
         txtSearch.Text = ""
         txtSearch.Focus()
         ' Cur_Row counts the rows read, so the label shows how many records were loaded.
-        lblRecordCount.Text = StringTable2.GetString(29531) & Cur_Row & StringTable2.GetString(29550)
+        lblCount.Text = StringTable2.GetString(29531) & Cur_Row & StringTable2.GetString(29550)
         ' Set after the count text so the total sits just right of the count label's current
         ' width.
-        lblTotal.Left = lblRecordCount.Left + lblRecordCount.Width + Support.ConstantTable.ReadInt32(15304)
-        GrdList.OptionsBehavior.Editable = Support.ConstantTable.ReadInt32(15308) <> 0
+        lblTotal.Left = lblCount.Left + lblCount.Width + Support.ConstantTable.ReadInt32(15304)
+        gvCash.OptionsBehavior.Editable = Support.ConstantTable.ReadInt32(15308) <> 0
         btnPrint.Enabled = Support.ConstantTable.ReadInt32(15312) <> 0
         Return _cashTable
     End Function

@@ -74,14 +74,14 @@ Partial Public Class frmCashMain
         txtSearch.Text = ""
         txtSearch.Focus()
 
-        lblRecordCount.Text = StringTable2.GetString(29531) & Count & StringTable2.GetString(29550)
+        lblCount.Text = StringTable2.GetString(29531) & Count & StringTable2.GetString(29550)
         ' This runs after the label text is set, so the panel is placed using the label's current
         ' width.
-        pnlSearch.Left = lblRecordCount.Left + lblRecordCount.Width + ResourceReader.ReadInt32(15440)
+        pnlSearch.Left = lblCount.Left + lblCount.Width + ResourceReader.ReadInt32(15440)
 
-        GrdList.OptionsBehavior.AutoExpandAllGroups = ResourceReader.ReadInt32(15444) <> 0
-        GrdData.Visible = ResourceReader.ReadInt32(15448) <> 0
-        GrdData.Visible = ResourceReader.ReadInt32(15452) <> 0
+        grdvGrid1.OptionsBehavior.AutoExpandAllGroups = ResourceReader.ReadInt32(15444) <> 0
+        grdGrid1.Visible = ResourceReader.ReadInt32(15448) <> 0
+        grdGrid1.Visible = ResourceReader.ReadInt32(15452) <> 0
         Return _cashTable
     End Function
 
@@ -90,26 +90,26 @@ Partial Public Class frmCashMain
     ''' summaries.
     ''' </summary>
     Public Sub GroupAllData()
-        GrdList.ClearGrouping()
-        GrdList.GroupSummary.Clear()
+        grdvGrid1.ClearGrouping()
+        grdvGrid1.GroupSummary.Clear()
 
-        GrdList.OptionsView.ShowFooter = ResourceReader.ReadInt32(15456) <> 0
-        GrdList.OptionsView.GroupFooterShowMode = CType(ResourceReader.ReadInt32(15460), GroupFooterShowMode)
+        grdvGrid1.OptionsView.ShowFooter = ResourceReader.ReadInt32(15456) <> 0
+        grdvGrid1.OptionsView.GroupFooterShowMode = CType(ResourceReader.ReadInt32(15460), GroupFooterShowMode)
 
         Dim Col1 As New GridColumn
         ' This column must exist in the view, because the next lines use it directly.
-        Col1 = GrdList.Columns(StringTable2.GetString(27584))
+        Col1 = grdvGrid1.Columns(StringTable2.GetString(27584))
 
         Col1.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(15464), DevExpress.Data.SummaryItemType)
         Col1.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
-        GrdList.GroupSummary.Add(CType(ResourceReader.ReadInt32(15468), DevExpress.Data.SummaryItemType), StringTable2.GetString(27584))
+        grdvGrid1.GroupSummary.Add(CType(ResourceReader.ReadInt32(15468), DevExpress.Data.SummaryItemType), StringTable2.GetString(27584))
 
         Dim Col As New GridColumn
-        Col = GrdList.Columns(StringTable2.GetString(17092))
+        Col = grdvGrid1.Columns(StringTable2.GetString(17092))
 
         Col.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(15472), DevExpress.Data.SummaryItemType)
         Col.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        GrdList.GroupSummary.Add(CType(ResourceReader.ReadInt32(15476), DevExpress.Data.SummaryItemType), StringTable2.GetString(17092))
+        grdvGrid1.GroupSummary.Add(CType(ResourceReader.ReadInt32(15476), DevExpress.Data.SummaryItemType), StringTable2.GetString(17092))
     End Sub
 
 End Class

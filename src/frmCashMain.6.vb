@@ -8,31 +8,31 @@ Partial Public Class frmCashMain
     Public Sub GroupAllDataProduct()
         ' The same refresh-then-clear pair opens RefreshAndSaveCash, so both paths start the view
         ' from the same state before summaries are added.
-        GridRefresher.Invoke(GrdList)
-        CostCenters.Invoke(QuantityRounder.Invoke(GrdList))
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(GrdList), ResourceReader.ReadInt32(15480) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(GrdList), ResourceReader.ReadInt32(15484))
+        GridRefresher.Invoke(grvGrupoProduct)
+        CostCenters.Invoke(QuantityRounder.Invoke(grvGrupoProduct))
+        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15480) <> 0)
+        Holder055.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15484))
 
         Dim secondColumn As GridColumn
         Dim firstColumn As GridColumn = SharedHolder129.InvokeStatic()
         ' Each column is looked up on the view by field name; the group summary item below must be
         ' given the same name, or it totals a different field.
-        firstColumn = CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(18436))
+        firstColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(18436))
         SummaryTypeSetter.Invoke(Holder003.Invoke(firstColumn), ResourceReader.ReadInt32(15488))
         ScheduleHolder.Invoke(Holder003.Invoke(firstColumn), StringTable2.GetString(31600))
-        Dim firstGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(GrdList), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
+        Dim firstGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
 
         secondColumn = SharedHolder129.InvokeStatic()
-        secondColumn = CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(27700))
+        secondColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27700))
         SummaryTypeSetter.Invoke(Holder003.Invoke(secondColumn), ResourceReader.ReadInt32(15496))
         ScheduleHolder.Invoke(Holder003.Invoke(secondColumn), StringTable2.GetString(31518))
-        Dim secondGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(GrdList), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
+        Dim secondGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
 
         Dim thirdColumn As GridColumn = SharedHolder129.InvokeStatic()
-        thirdColumn = CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(17092))
+        thirdColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(17092))
         SummaryTypeSetter.Invoke(Holder003.Invoke(thirdColumn), ResourceReader.ReadInt32(15504))
         ScheduleHolder.Invoke(Holder003.Invoke(thirdColumn), StringTable2.GetString(31559))
-        Dim thirdGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(GrdList), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
+        Dim thirdGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
     End Sub
 
     Private Sub HandleFormShown(sender As Object, e As EventArgs)
@@ -86,11 +86,11 @@ Partial Public Class frmCashMain
             ' together, and keep this block in step with the identical one in
             ' HandleAmountKeyPress.
             If If(BoolConverter.Invoke(chkGroup), 1, 0) = ResourceReader.ReadInt32(15544) Then
-                GridBinder.Invoke(GrdData, LoadCashTable(ResourceReader.ReadInt32(15548) <> 0, ResourceReader.ReadInt32(15552)))
-                ConfigureCashGrid()
+                GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15548) <> 0, ResourceReader.ReadInt32(15552)))
+                ConfigureGridColumns()
                 ItemsLayoutHolder.Invoke(Me)
             Else
-                GridBinder.Invoke(GrdData, LoadCashTable(ResourceReader.ReadInt32(15556) <> 0, ResourceReader.ReadInt32(15560)))
+                GridBinder.Invoke(grdCash, LoadCashTable(ResourceReader.ReadInt32(15556) <> 0, ResourceReader.ReadInt32(15560)))
                 ConfigureCashGrid()
                 TamarackHolder.Invoke(Me)
             End If
@@ -100,10 +100,10 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub LoadCashData(sender As Object, e As EventArgs)
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(GrdData))) = ResourceReader.ReadInt32(15572) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
         Else
             Try
-                _lastRecordCount = Holder23.InvokeStatic(SelfHolder134.Invoke(CriteriaBuilder.Invoke(GrdList, ProtectedSelfHolder041.Invoke(GrdList), CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(27322)))))
+                _lastRecordCount = Holder23.InvokeStatic(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grvGrupoProduct, ProtectedSelfHolder041.Invoke(grvGrupoProduct), CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27322)))))
                 ' Or, not OrElse, so both operands are always evaluated.
                 If Holder011.InvokeStatic(_lastRecordCount) Or If(_lastRecordCount > ResourceReader.ReadInt32(15576), 1, 0) = ResourceReader.ReadInt32(15580) Then
                     Return
@@ -111,7 +111,7 @@ Partial Public Class frmCashMain
                 ' The view is checked again after IsExported is set, and this second check can
                 ' still stop the detail form from opening.
                 DatabaseModule.IsExported = ResourceReader.ReadInt32(15584) <> 0
-                If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(GrdData))) = ResourceReader.ReadInt32(15588) Then
+                If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCash))) = ResourceReader.ReadInt32(15588) Then
                     Return
                 End If
                 ' These values apply only while ShowCashDetail runs; both flags are assigned again
@@ -138,11 +138,11 @@ Partial Public Class frmCashMain
                 SlotHolder075.Invoke(txtobser, PolicyHolder.Invoke(PolicyHolder.Invoke(FiscalYearHolder.InvokeStatic(SelfHolder042.InvokeStatic(Holder045.Invoke(txtobser)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(15628), ResourceReader.ReadInt32(15632), ResourceReader.ReadInt32(15636)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
                 Try
                     If If(BoolConverter.Invoke(chkGroup), 1, 0) = ResourceReader.ReadInt32(15640) Then
-                        GridBinder.Invoke(GrdData, LoadCashTable(ResourceReader.ReadInt32(15644) <> 0, ResourceReader.ReadInt32(15648)))
-                        ConfigureCashGrid()
+                        GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15644) <> 0, ResourceReader.ReadInt32(15648)))
+                        ConfigureGridColumns()
                         ItemsLayoutHolder.Invoke(Me)
                     Else
-                        GridBinder.Invoke(GrdData, LoadCashTable(ResourceReader.ReadInt32(15652) <> 0, ResourceReader.ReadInt32(15656)))
+                        GridBinder.Invoke(grdCash, LoadCashTable(ResourceReader.ReadInt32(15652) <> 0, ResourceReader.ReadInt32(15656)))
                         ConfigureCashGrid()
                         TamarackHolder.Invoke(Me)
                     End If
@@ -161,12 +161,12 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub RefreshAndSaveCash(sender As Object, e As EventArgs)
-        GridRefresher.Invoke(GrdList)
-        CostCenters.Invoke(QuantityRounder.Invoke(GrdList))
+        GridRefresher.Invoke(grvGrupoProduct)
+        CostCenters.Invoke(QuantityRounder.Invoke(grvGrupoProduct))
         ' This always loads the cash items path, whatever the state of chkGroup.
-        GridBinder.Invoke(GrdData, LoadCashTable(ResourceReader.ReadInt32(15676) <> 0, ResourceReader.ReadInt32(15680)))
-        ConfigureCashGrid()
+        GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15676) <> 0, ResourceReader.ReadInt32(15680)))
+        ConfigureGridColumns()
         ItemsLayoutHolder.Invoke(Me)
-        ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15684) <> 0)
+        ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15684) <> 0)
     End Sub
 End Class

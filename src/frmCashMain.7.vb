@@ -14,25 +14,25 @@ Partial Public Class frmCashMain
 
         If bFlag Then
         Else
-            GridBinder.Invoke(GrdData, BuildCashTable(CByte(ResourceReader.ReadInt32(15692))))
+            GridBinder.Invoke(grdLoadBook, BuildSummaryTable(CByte(ResourceReader.ReadInt32(15692))))
             FormUpdater.Invoke(Me)
             ' When the grid check matches, the handler exits after rebinding, so no group
             ' summaries are added.
-            bFlag = (PanelRegistry.Invoke(GrdList) = ResourceReader.ReadInt32(15696))
+            bFlag = (PanelRegistry.Invoke(grdViewLoadBook) = ResourceReader.ReadInt32(15696))
             If bFlag Then Exit Sub
 
-            GridRefresher.Invoke(GrdList)
-            CostCenters.Invoke(QuantityRounder.Invoke(GrdList))
+            GridRefresher.Invoke(grdViewLoadBook)
+            CostCenters.Invoke(QuantityRounder.Invoke(grdViewLoadBook))
             ' Both calls act on the same column, which the first summary item names as well.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15700))
-            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15704) <> 0)
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(GrdList), CType(ResourceReader.ReadInt32(15708), GroupFooterShowMode))
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15700))
+            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15704) <> 0)
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(grdViewLoadBook), CType(ResourceReader.ReadInt32(15708), GroupFooterShowMode))
 
             firstItem = Holder120.Run()
             Holder084.Invoke(firstItem, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(firstItem, CType(ResourceReader.ReadInt32(15712), SummaryItemType))
             ScheduleHolder.Invoke(firstItem, StringTable2.GetString(31885))
-            Dim firstIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(GrdList), firstItem)
+            Dim firstIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), firstItem)
 
             secondItem = Holder120.Run()
             Holder084.Invoke(secondItem, StringTable2.GetString(27584))
@@ -40,14 +40,14 @@ Partial Public Class frmCashMain
             ScheduleHolder.Invoke(secondItem, StringTable2.GetString(31930))
             ' Only the second item is also tied to a column object; the first gets its column by
             ' name alone.
-            QuarryHolder.Invoke(secondItem, CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(27584)))
-            Dim secondIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(GrdList), secondItem)
+            QuarryHolder.Invoke(secondItem, CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27584)))
+            Dim secondIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), secondItem)
         End If
     End Sub
 
     Private Sub OnCloseClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        GridBinder.Invoke(GrdData, BuildCashTable())
-        ConfigureCashGrid()
+        GridBinder.Invoke(grdLoadBook, BuildCashTable())
+        ConfigureGridColumns()
         FormUpdater.Invoke(Me)
     End Sub
 
@@ -61,7 +61,7 @@ Partial Public Class frmCashMain
         Dim sNewCmm() As String
         ' When this check on the grid matches, the handler does nothing, so no prompt is shown and
         ' no record is touched.
-        Dim bFlag As Boolean = (If(PanelRegistry.Invoke(GrdList) > ResourceReader.ReadInt32(15720), 1, 0) = ResourceReader.ReadInt32(15724))
+        Dim bFlag As Boolean = (If(PanelRegistry.Invoke(grdViewLoadBook) > ResourceReader.ReadInt32(15720), 1, 0) = ResourceReader.ReadInt32(15724))
 
         If bFlag Then
         Else
@@ -73,8 +73,8 @@ Partial Public Class frmCashMain
                 Try
                     ' The id and the close date are read from the same grid row, so the date in
                     ' the prompt matches the records that get updated.
-                    nSqlId = Holder23.Run(SelfHolder134.Invoke(CriteriaBuilder.Invoke(GrdList, ProtectedSelfHolder041.Invoke(GrdList), CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(27322)))))
-                    sCloseDate = SelfHolder134.Invoke(CriteriaBuilder.Invoke(GrdList, ProtectedSelfHolder041.Invoke(GrdList), CypressHolder.Invoke(UnitHolder.Invoke(GrdList), StringTable2.GetString(17092))))
+                    nSqlId = Holder23.Run(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grdViewLoadBook, ProtectedSelfHolder041.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27322)))))
+                    sCloseDate = SelfHolder134.Invoke(CriteriaBuilder.Invoke(grdViewLoadBook, ProtectedSelfHolder041.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17092))))
                     cd = CByte(SharedHolder117.Run(DayHolder.Run(StringTable2.GetString(32113), sCloseDate), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(15736), MessageBoxButtons), CType(ResourceReader.ReadInt32(15740), MessageBoxIcon), CType(ResourceReader.ReadInt32(15744), MessageBoxDefaultButton)))
                     bFlag = (cd = ResourceReader.ReadInt32(15748))
                     ' Nothing is written unless the answer to the close prompt matches the
@@ -117,11 +117,11 @@ Partial Public Class frmCashMain
                             Dim bDone As Boolean = ZincHolder.Invoke(_dataBase, sQuery)
                             Dim rsDone As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
                         End If
-                        BarcodeLabels.Invoke(GrdList, ProtectedSelfHolder041.Invoke(GrdList))
-                        ModuleHolder.Invoke(lblRecordCount, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(PanelRegistry.Invoke(GrdList)), StringTable2.GetString(29550)))
-                        ' picStatus is placed from two values read off lblRecordCount plus a fixed
+                        BarcodeLabels.Invoke(grdViewLoadBook, ProtectedSelfHolder041.Invoke(grdViewLoadBook))
+                        ModuleHolder.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(PanelRegistry.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
+                        ' picStatus is placed from two values read off lblStatus plus a fixed
                         ' offset, so this must run after the label text is set.
-                        AddressHolder.Invoke(picStatus, CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(15780))
+                        AddressHolder.Invoke(picStatus, CompanyHolder.Invoke(lblStatus) + InstanceHolder021.Invoke(lblStatus) + ResourceReader.ReadInt32(15780))
                     End If
                 Catch exc As Exception
                     NavigationBar.Run(exc)
@@ -139,8 +139,8 @@ Partial Public Class frmCashMain
         ' above is the only effect.
         If If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(15784) Then
         Else
-            GridBinder.Invoke(GrdData, BuildCashTable(CByte(ResourceReader.ReadInt32(15788))))
-            ConfigureCashGrid()
+            GridBinder.Invoke(grdLoadBook, BuildCashTable(CByte(ResourceReader.ReadInt32(15788))))
+            ConfigureGridColumns2()
             FormUpdater.Invoke(Me)
         End If
     End Sub

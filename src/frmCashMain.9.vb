@@ -10,7 +10,7 @@ Partial Public Class frmCashMain
     ''' the open, is reported in a message box.
     ''' </summary>
     Private Sub ExportAndOpenDocument(sender As Object, e As EventArgs)
-        If GrdList.RowCount = ResourceReader.ReadInt32(16128) Then
+        If RepGridView.RowCount = ResourceReader.ReadInt32(16128) Then
             Exit Sub
         End If
 
@@ -21,7 +21,7 @@ Partial Public Class frmCashMain
         Try
             With saveXLS
                 ' The row count picks which file-type filter the dialog offers.
-                If GrdList.RowCount < ResourceReader.ReadInt32(16136) Then
+                If RepGridView.RowCount < ResourceReader.ReadInt32(16136) Then
                     .Filter = StringTable2.GetString(33764)
                 Else
                     .Filter = StringTable2.GetString(33835)
@@ -37,9 +37,9 @@ Partial Public Class frmCashMain
                     ' Only a name ending in the checked extension gets the older xls format. Every
                     ' other name is written as xlsx.
                     If Strings.Right(saveXLS.FileName, ResourceReader.ReadInt32(16148)) = StringTable2.GetString(33918) Then
-                        GrdData.ExportToXls(saveXLS.FileName)
+                        RepViewer.ExportToXls(saveXLS.FileName)
                     Else
-                        GrdData.ExportToXlsx(saveXLS.FileName)
+                        RepViewer.ExportToXlsx(saveXLS.FileName)
                     End If
 
                     Process.Start(saveXLS.FileName)
@@ -54,7 +54,7 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub ExportPrintableAndOpen(sender As Object, e As EventArgs)
-        If GrdList.RowCount = ResourceReader.ReadInt32(16172) Then
+        If RepGridView.RowCount = ResourceReader.ReadInt32(16172) Then
             Exit Sub
         End If
 
@@ -73,12 +73,12 @@ Partial Public Class frmCashMain
         Select Case savePDF.ShowDialog
             Case DialogResult.OK
 
-                GrdList.OptionsPrint.AutoWidth = ResourceReader.ReadInt32(16188) <> 0
+                RepGridView.OptionsPrint.AutoWidth = ResourceReader.ReadInt32(16188) <> 0
 
                 Dim prtsys As New DevExpress.XtraPrinting.PrintingSystem
                 Dim link As New DevExpress.XtraPrinting.PrintableComponentLink(prtsys)
 
-                link.Component = GrdData
+                link.Component = RepViewer
 
                 ' The document must be built before ExportToPdf, or there is nothing to export.
                 link.CreateDocument()
