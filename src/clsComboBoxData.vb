@@ -6,6 +6,11 @@ Imports Support
 ''' </summary>
 Public Class clsComboBoxData
 
+    ''' <summary>PopulateComboBox under the name the cash window calls it by.</summary>
+    Public Sub FillComboBox(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing)
+        PopulateComboBox(cmbCtrl, strTable, strFieldName, strFieldPK)
+    End Sub
+
     Public Sub PopulateComboBox(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing)
         Dim myDatatable As DataTable
         Dim sql As String

@@ -74,7 +74,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12388)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12392)) = InstanceHolder048.Invoke(GetFlagFromDataBase())
                 parts(ResourceReader.ReadInt32(12396)) = StringTable2.GetString(22544)
-                parts(ResourceReader.ReadInt32(12400)) = SelfHolder007.Invoke(Holder48.Invoke(Holder045.Invoke(txtItemCount)))
+                parts(ResourceReader.ReadInt32(12400)) = SelfHolder007.Invoke(Holder48.Invoke(Holder045.Invoke(txtCount)))
                 parts(ResourceReader.ReadInt32(12404)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12408)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtClosingCash)))
                 parts(ResourceReader.ReadInt32(12412)) = StringTable2.GetString(22544)
@@ -129,7 +129,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12600)) = StringTable2.GetString(23071)
                 parts(ResourceReader.ReadInt32(12604)) = InstanceHolder048.Invoke(GetFlagFromDataBase())
                 parts(ResourceReader.ReadInt32(12608)) = StringTable2.GetString(23112)
-                parts(ResourceReader.ReadInt32(12612)) = SelfHolder007.Invoke(Holder48.Invoke(Holder045.Invoke(txtItemCount)))
+                parts(ResourceReader.ReadInt32(12612)) = SelfHolder007.Invoke(Holder48.Invoke(Holder045.Invoke(txtCount)))
                 parts(ResourceReader.ReadInt32(12616)) = StringTable2.GetString(23159)
                 parts(ResourceReader.ReadInt32(12620)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtClosingCash)))
                 parts(ResourceReader.ReadInt32(12624)) = StringTable2.GetString(23206)
@@ -176,8 +176,8 @@ Partial Public Class frmCashDetail
                 found = ResourceReader.ReadInt32(12756) <> 0
                 Do While InstanceHolder109.Invoke(DatabaseModule.Reader)
                     rowId = Holder23.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248))))
-                    For rowIndex = ResourceReader.ReadInt32(12760) To KestrelHolder.GetLimit(DetailGrid) - ResourceReader.ReadInt32(12764) Step ResourceReader.ReadInt32(12784)
-                        If OpalHolder.Invoke(Holder23.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), rowIndex)), ResourceReader.ReadInt32(12768))), ResourceReader.ReadInt32(12772) <> 0) Then
+                    For rowIndex = ResourceReader.ReadInt32(12760) To KestrelHolder.GetLimit(grdDetails) - ResourceReader.ReadInt32(12764) Step ResourceReader.ReadInt32(12784)
+                        If OpalHolder.Invoke(Holder23.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), rowIndex)), ResourceReader.ReadInt32(12768))), ResourceReader.ReadInt32(12772) <> 0) Then
                             found = ResourceReader.ReadInt32(12776) <> 0
                             Exit For
                         End If
@@ -200,42 +200,42 @@ Partial Public Class frmCashDetail
             DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(24399), SlotHolder009.Invoke(_savedId))
             ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
 
-            For insertIndex = ResourceReader.ReadInt32(12816) To KestrelHolder.GetLimit(DetailGrid) - ResourceReader.ReadInt32(12820) Step ResourceReader.ReadInt32(12852)
+            For insertIndex = ResourceReader.ReadInt32(12816) To KestrelHolder.GetLimit(grdDetails) - ResourceReader.ReadInt32(12820) Step ResourceReader.ReadInt32(12852)
                 DatabaseModule.SqlText = SharedHolder062.Invoke(
                     DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(
                     DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(
                     DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(
                         DayHolder.Invoke(DayHolder.Invoke(DayHolder.Invoke(StringTable2.GetString(24496), SlotHolder009.Invoke(_savedId)), StringTable2.GetString(24762)), StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), insertIndex)), ResourceReader.ReadInt32(12824)))),
+                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12824)))),
                         StringTable2.GetString(24767)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), insertIndex)), ResourceReader.ReadInt32(12828)))),
+                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12828)))),
                         StringTable2.GetString(24767)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), insertIndex)), ResourceReader.ReadInt32(12832)))),
+                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12832)))),
                         StringTable2.GetString(24767)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), insertIndex)), ResourceReader.ReadInt32(12836)))),
+                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12836)))),
                         StringTable2.GetString(24762)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), insertIndex)), ResourceReader.ReadInt32(12840)))),
+                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12840)))),
                         StringTable2.GetString(24762)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), insertIndex)), ResourceReader.ReadInt32(12844)))),
+                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12844)))),
                         StringTable2.GetString(24762)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), insertIndex)), ResourceReader.ReadInt32(12848)))),
+                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12848)))),
                         StringTable2.GetString(232)),
                         StringTable2.GetString(24774)))
                 ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
             Next
 
-            For updateIndex = ResourceReader.ReadInt32(12856) To KestrelHolder.GetLimit(DetailGrid) - ResourceReader.ReadInt32(12860) Step ResourceReader.ReadInt32(12904)
+            For updateIndex = ResourceReader.ReadInt32(12856) To KestrelHolder.GetLimit(grdDetails) - ResourceReader.ReadInt32(12860) Step ResourceReader.ReadInt32(12904)
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12864))
                 parts(ResourceReader.ReadInt32(12868)) = StringTable2.GetString(24777)
-                parts(ResourceReader.ReadInt32(12872)) = StaffRoster.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), updateIndex)), ResourceReader.ReadInt32(12876)))) - (SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), updateIndex)), ResourceReader.ReadInt32(12880)))) - SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), updateIndex)), ResourceReader.ReadInt32(12884))))))
+                parts(ResourceReader.ReadInt32(12872)) = StaffRoster.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12876)))) - (SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12880)))) - SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12884))))))
                 parts(ResourceReader.ReadInt32(12888)) = StringTable2.GetString(24358)
-                parts(ResourceReader.ReadInt32(12892)) = SlotHolder009.Invoke(ExpiryMonitor.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(DetailGrid), updateIndex)), ResourceReader.ReadInt32(12896)))))
+                parts(ResourceReader.ReadInt32(12892)) = SlotHolder009.Invoke(ExpiryMonitor.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12896)))))
                 parts(ResourceReader.ReadInt32(12900)) = ""
                 DatabaseModule.SqlText = SharedHolder031.Invoke(parts)
                 ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)

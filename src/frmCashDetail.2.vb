@@ -75,7 +75,7 @@ Partial Public Class frmCashDetail
             cboCashYear.SelectedIndex = CInt(CDbl(dtCash.Rows(ResourceReader.ReadInt32(10292)).Item(StringTable2.GetString(17339)).ToString) - ResourceReader.ReadDouble(10296))
 
             ' Currency
-            _comboBoxData.PopulateComboBox(cboCurrency, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
+            _comboBoxData.FillComboBox(cboCurrency, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
             ' This runs after FillComboBox so the selected value can match an entry in the
             ' newly filled list.
             cboCurrency.SelectedValue = "" & dtCash.Rows(ResourceReader.ReadInt32(10304)).Item(StringTable2.GetString(14220)).ToString
@@ -97,16 +97,16 @@ Partial Public Class frmCashDetail
                 daCashDetail.Fill(DatabaseModule.Table)
             End Using
 
-            DetailGrid.Rows.Clear()
+            grdCashDetail.Rows.Clear()
             ' One grid row is created for each detail row, so the loop below can fill rows by
             ' index.
-            DetailGrid.Rows.Add(DatabaseModule.Table.Rows.Count)
+            grdCashDetail.Rows.Add(DatabaseModule.Table.Rows.Count)
 
             drCashDetail = DatabaseModule.Table.CreateDataReader()
             intRow = ResourceReader.ReadInt32(10324)
             If drCashDetail.HasRows Then
                 While drCashDetail.Read()
-                    With DetailGrid
+                    With grdCashDetail
                         .Rows(intRow).Cells(ResourceReader.ReadInt32(10328)).Value = drCashDetail.Item(StringTable2.GetString(8966)).ToString
                         .Rows(intRow).Cells(ResourceReader.ReadInt32(10332)).Value = drCashDetail.Item(StringTable2.GetString(8985)).ToString
                         .Rows(intRow).Cells(ResourceReader.ReadInt32(10336)).Value = drCashDetail.Item(StringTable2.GetString(9004)).ToString

@@ -11,7 +11,7 @@ Partial Class frmCashDetail
     ''' ReadDouble (10528 then 10536), so any read added later needs its own slot.
     ''' </summary>
     Private Sub InitializeDetailGrid()
-        Dim grid As DataGridViewX = Me.DetailGrid
+        Dim grid As DataGridViewX = Me.dgv
         Dim column1, column2 As DataGridViewTextBoxColumn
         Dim column11, column12, column13 As DataGridViewDoubleInputColumn
         Dim column14, column3 As DataGridViewTextBoxColumn
@@ -64,7 +64,7 @@ Partial Class frmCashDetail
         column13 = Holder129.Create()
         column14 = SlotHolder105.Create()
 
-        Dim columns As DataGridViewColumnCollection = EquipmentHolder.Run(Me.DetailGrid)
+        Dim columns As DataGridViewColumnCollection = EquipmentHolder.Run(Me.dgv)
         ' The array length and every slot index are stored values, so column order follows the
         ' stored indices rather than the variable numbers. If two indices are equal, the later
         ' column overwrites the earlier one. An index at or past the stored length throws

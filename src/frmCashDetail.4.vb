@@ -34,7 +34,7 @@ Partial Public Class frmCashDetail
         DatabaseModule.Reader = cmd.ExecuteReader()
         ' The row count is read before anything is added, so it gives the index the new line
         ' is expected to take when appended below.
-        newRowIndex = DetailGrid.RowCount
+        newRowIndex = dgvDetail.RowCount
         ' Read is called once, so only the first returned record is used; HasRows then decides
         ' whether the item exists.
         DatabaseModule.Reader.Read()
@@ -45,23 +45,23 @@ Partial Public Class frmCashDetail
 
             ' The scan stops at the first line with the same item code, so any later duplicate
             ' line is left unchanged.
-            For rowIndex = ResourceReader.ReadInt32(10700) To DetailGrid.RowCount - ResourceReader.ReadInt32(10704) Step ResourceReader.ReadInt32(10772)
-                If DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10708)).Value = DatabaseModule.Reader(StringTable2.GetString(8966)) Then
-                    DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10716)).Value = Format(CDbl(DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10720)).Value) + ResourceReader.ReadDouble(10724), StringTable2.GetString(10638))
+            For rowIndex = ResourceReader.ReadInt32(10700) To dgvDetail.RowCount - ResourceReader.ReadInt32(10704) Step ResourceReader.ReadInt32(10772)
+                If dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10708)).Value = DatabaseModule.Reader(StringTable2.GetString(8966)) Then
+                    dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10716)).Value = Format(CDbl(dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10720)).Value) + ResourceReader.ReadDouble(10724), StringTable2.GetString(10638))
                     ' The line amount is the product of two cells; for example, 4 and 50 give
                     ' 200.
-                    amount = CDbl(DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10732)).Value * DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10736)).Value)
+                    amount = CDbl(dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10732)).Value * dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10736)).Value)
                     If chkAmountDiscount.Checked Then
-                        DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10740)).Value = amount - DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10744)).Value
+                        dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10740)).Value = amount - dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10744)).Value
                     Else
                         ' Here the discount is the amount times the rate cell divided by a
                         ' stored divisor.
-                        discount = CDbl(amount * DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10748)).Value / ResourceReader.ReadInt32(10752))
-                        DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10756)).Value = amount - discount
+                        discount = CDbl(amount * dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10748)).Value / ResourceReader.ReadInt32(10752))
+                        dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10756)).Value = amount - discount
                     End If
                     CalculateCashDetail()
                     ' This label is set after the recalculation, from the updated row's cell.
-                    lblTotal.Text = Format(CDbl(DetailGrid.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10760)).Value), StringTable2.GetString(9062))
+                    lblTotal.Text = Format(CDbl(dgvDetail.Rows(rowIndex).Cells(ResourceReader.ReadInt32(10760)).Value), StringTable2.GetString(9062))
                     found = ResourceReader.ReadInt32(10764) <> 0
                     result = ResourceReader.ReadInt32(10768) <> 0
                     Exit For
@@ -74,12 +74,12 @@ Partial Public Class frmCashDetail
                 If AppFlags.IsQuietMode Then
                     ' This early return closes the reader and disposes the command too,
                     ' because the shared reader would otherwise stay open for the next call.
-                    If If(DetailGrid.RowCount < ResourceReader.ReadInt32(10780), 1, 0) = ResourceReader.ReadInt32(10784) Then
+                    If If(dgvDetail.RowCount < ResourceReader.ReadInt32(10780), 1, 0) = ResourceReader.ReadInt32(10784) Then
                         MessageBox.Show(StringTable2.GetString(18741), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(10788), MessageBoxButtons), CType(ResourceReader.ReadInt32(10792), MessageBoxIcon))
                         DatabaseModule.Reader.Close()
                         cmd.Dispose()
-                        txtItemCode.Text = ""
-                        txtItemCode.Focus()
+                        txtCode.Text = ""
+                        txtCode.Focus()
                         result = ResourceReader.ReadInt32(10796) <> 0
                         Return result
                     End If
@@ -87,22 +87,22 @@ Partial Public Class frmCashDetail
 
                 values = New Object(ResourceReader.ReadInt32(10800) - 1) {}
                 values(ResourceReader.ReadInt32(10804)) = newRowIndex
-                DetailGrid.Rows.Add(values)
+                dgvDetail.Rows.Add(values)
 
                 ' Cells are filled by newRowIndex, so this relies on Add having appended at
                 ' that index.
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10808)).Value = DatabaseModule.Reader(StringTable2.GetString(8966))
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10812)).Value = DatabaseModule.Reader(StringTable2.GetString(8985))
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10816)).Value = DatabaseModule.Reader(StringTable2.GetString(9004))
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10820)).Value = Format(CDbl(DatabaseModule.Reader(StringTable2.GetString(9027))), StringTable2.GetString(10638))
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10824)).Value = StringTable2.GetString(18971)
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10828)).Value = DatabaseModule.Reader(StringTable2.GetString(18453))
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10832)).Value = StringTable2.GetString(10638)
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10836)).Value = StringTable2.GetString(12928)
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10840)).Value = DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10844)).Value * DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10848)).Value
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10852)).Value = DatabaseModule.Reader(StringTable2.GetString(18495))
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10856)).Value = DatabaseModule.Reader(StringTable2.GetString(18510))
-                DetailGrid.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10860)).Value = DatabaseModule.Reader(StringTable2.GetString(18529))
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10808)).Value = DatabaseModule.Reader(StringTable2.GetString(8966))
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10812)).Value = DatabaseModule.Reader(StringTable2.GetString(8985))
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10816)).Value = DatabaseModule.Reader(StringTable2.GetString(9004))
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10820)).Value = Format(CDbl(DatabaseModule.Reader(StringTable2.GetString(9027))), StringTable2.GetString(10638))
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10824)).Value = StringTable2.GetString(18971)
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10828)).Value = DatabaseModule.Reader(StringTable2.GetString(18453))
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10832)).Value = StringTable2.GetString(10638)
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10836)).Value = StringTable2.GetString(12928)
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10840)).Value = dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10844)).Value * dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10848)).Value
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10852)).Value = DatabaseModule.Reader(StringTable2.GetString(18495))
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10856)).Value = DatabaseModule.Reader(StringTable2.GetString(18510))
+                dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10860)).Value = DatabaseModule.Reader(StringTable2.GetString(18529))
                 lblTotal.Text = Format(CDbl(DatabaseModule.Reader(StringTable2.GetString(9027))), StringTable2.GetString(9403))
 
                 ' Printing and recalculation are exclusive; only one of them runs for a new
@@ -122,8 +122,8 @@ Partial Public Class frmCashDetail
         ' This runs when no record was found as well; result then keeps its initial value.
         DatabaseModule.Reader.Close()
         cmd.Dispose()
-        txtItemCode.Text = ""
-        txtItemCode.Focus()
+        txtCode.Text = ""
+        txtCode.Focus()
 
         Return result
 

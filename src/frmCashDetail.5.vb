@@ -2,7 +2,7 @@ Partial Public Class frmCashDetail
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Sums the sale lines in DetailGrid, writes a value back into each line, and then fills the
+    ''' Sums the sale lines in grdDetail, writes a value back into each line, and then fills the
     ''' total, rate, adjustment and net boxes according to CalculationMode.
     ''' </summary>
     Private Sub PrintCashDetail2()
@@ -12,35 +12,35 @@ Partial Public Class frmCashDetail
         totalTax = Support.ConstantTable.ReadDouble(10884)
         totalDeduction = Support.ConstantTable.ReadDouble(10892)
         Dim totalAmount As Double = Support.ConstantTable.ReadDouble(10900)
-        ' txtItemCount is reset before the loop because the loop adds to whatever text it holds.
-        Support.SlotHolder075.Invoke(txtItemCount, Support.SelfHolder007.Call(Support.ConstantTable.ReadInt32(10908)))
+        ' txtCount is reset before the loop because the loop adds to whatever text it holds.
+        Support.SlotHolder075.Invoke(txtCount, Support.SelfHolder007.Call(Support.ConstantTable.ReadInt32(10908)))
         Dim firstRow As Integer = Support.ConstantTable.ReadInt32(10912)
         Dim lineAmount As Double, deduction As Double, netValue As Double, ratio As Double, grossValue As Double, factor As Double
         ' The loop runs from firstRow up to and including lastRow.
-        Dim lastRow As Integer = Support.RoundingHolder.Invoke(Support.Holder41.Invoke(DetailGrid)) - Support.ConstantTable.ReadInt32(10916)
+        Dim lastRow As Integer = Support.RoundingHolder.Invoke(Support.Holder41.Invoke(grdDetail)) - Support.ConstantTable.ReadInt32(10916)
         rowIndex = firstRow
 
         While rowIndex <= lastRow
 
-            lineAmount = Support.SharedHolder124.Call(Support.StockTransfers.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10920))), Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10924)))))
+            lineAmount = Support.SharedHolder124.Call(Support.StockTransfers.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10920))), Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10924)))))
             totalAmount += lineAmount
 
             If Support.BatchHolder2.Invoke(chkOption) Then
-                Support.ProtectedSelfHolder146.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10928)), Support.BudgetHolder2.Call(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10932)))))
-                totalBase += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10936))))
-                totalTax += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10940))))
+                Support.ProtectedSelfHolder146.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10928)), Support.BudgetHolder2.Call(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10932)))))
+                totalBase += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10936))))
+                totalTax += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10940))))
             Else
-                deduction = Support.SharedHolder124.Call(Support.SelfHolder077.Call(Support.StockTransfers.Call(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10944)))), Support.ConstantTable.ReadInt32(10948)))
+                deduction = Support.SharedHolder124.Call(Support.SelfHolder077.Call(Support.StockTransfers.Call(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10944)))), Support.ConstantTable.ReadInt32(10948)))
                 ' The line's own cell gets its amount minus its deduction, before the base cell is
                 ' read on the next line.
-                Support.ProtectedSelfHolder146.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10952)), lineAmount - deduction)
-                totalBase += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10956))))
+                Support.ProtectedSelfHolder146.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10952)), lineAmount - deduction)
+                totalBase += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10956))))
                 totalDeduction += deduction
             End If
 
-            ' The running count is kept only as the text of txtItemCount. Each row reads it, adds to
+            ' The running count is kept only as the text of txtCount. Each row reads it, adds to
             ' it and writes it back.
-            Support.SlotHolder075.Invoke(txtItemCount, Support.StaffRoster.Call(Support.RowanHolder.Call(Support.Holder045.Invoke(txtItemCount)) + Support.MemoryPool.Call(Support.ReportSourceResolver.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(DetailGrid), rowIndex)), Support.ConstantTable.ReadInt32(10960)))))))
+            Support.SlotHolder075.Invoke(txtCount, Support.StaffRoster.Call(Support.RowanHolder.Call(Support.Holder045.Invoke(txtCount)) + Support.MemoryPool.Call(Support.ReportSourceResolver.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10960)))))))
 
             rowIndex = rowIndex + Support.ConstantTable.ReadInt32(10964)
 

@@ -18,26 +18,26 @@ Partial Public Class frmCashDetail : Inherits DevExpress.XtraEditors.XtraForm
         Dim intAmount_GrandTotal As Double = ResourceReader.ReadDouble(11076)
         Dim iRowCountFirstIndex As Integer = ResourceReader.ReadInt32(11084)
         Dim intAmountReal, intCurrentDiscount As Double
-        Dim iRowCountLastIndex As Integer = DetailGrid.Rows.Count - ResourceReader.ReadInt32(11088)
+        Dim iRowCountLastIndex As Integer = dgvCashDetail.Rows.Count - ResourceReader.ReadInt32(11088)
 
         ' The loop overwrites the starting value read into iRowCount. Both the bounds and the step
         ' come from resource values, so rows outside this range are left out of every total.
         For iRowCount = iRowCountFirstIndex To iRowCountLastIndex Step ResourceReader.ReadInt32(11132)
             ' Both cells must hold numeric values. The line amount is the product of the two
             ' cells.
-            intAmountReal = CDbl(DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11092)).Value * DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11096)).Value)
+            intAmountReal = CDbl(dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11092)).Value * dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11096)).Value)
             intAmount_GrandTotal += intAmountReal
 
             ' Balance mode adds up balances and never touches intDiscount_Total. The other mode
             ' does the reverse, so txtAmount shows whichever total was built.
             If chkByBalance.Checked Then
-                DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11100)).Value = intAmountReal - DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11104)).Value
-                intCurrentTotalAmountReal += CDbl(DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11108)).Value)
-                intCurrentTotalAmount_Balance += CDbl(DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11112)).Value)
+                dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11100)).Value = intAmountReal - dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11104)).Value
+                intCurrentTotalAmountReal += CDbl(dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11108)).Value)
+                intCurrentTotalAmount_Balance += CDbl(dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11112)).Value)
             Else
-                intCurrentDiscount = CDbl(intAmountReal * DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11116)).Value / ResourceReader.ReadInt32(11120))
-                DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11124)).Value = intAmountReal - intCurrentDiscount
-                intCurrentTotalAmountReal += CDbl(DetailGrid.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11128)).Value)
+                intCurrentDiscount = CDbl(intAmountReal * dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11116)).Value / ResourceReader.ReadInt32(11120))
+                dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11124)).Value = intAmountReal - intCurrentDiscount
+                intCurrentTotalAmountReal += CDbl(dgvCashDetail.Rows(iRowCount).Cells(ResourceReader.ReadInt32(11128)).Value)
                 intDiscount_Total += intCurrentDiscount
             End If
         Next

@@ -26,24 +26,24 @@ Partial Public Class frmCashDetail
             Case 0, 1
                 ' Or evaluates both comparisons, and if either cell differs from its reference
                 ' value, both reset cells are overwritten before the amount is computed.
-                If DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11520)).Value <> ResourceReader.ReadInt32(11524) _
-                    Or DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11532)).Value <> ResourceReader.ReadInt32(11536) Then
-                    DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11544)).Value = ResourceReader.ReadDouble(11548)
-                    DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11556)).Value = ResourceReader.ReadDouble(11560)
+                If gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11520)).Value <> ResourceReader.ReadInt32(11524) _
+                    Or gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11532)).Value <> ResourceReader.ReadInt32(11536) Then
+                    gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11544)).Value = ResourceReader.ReadDouble(11548)
+                    gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11556)).Value = ResourceReader.ReadDouble(11560)
                 End If
                 If chkDiscAmount.Checked Then
                     ' In fixed-discount mode, a discount above the row's product is reset first,
                     ' so the subtraction below uses the reset value.
-                    If DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11568)).Value * DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11572)).Value < DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11576)).Value Then
-                        DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11584)).Value = ResourceReader.ReadDouble(11588)
+                    If gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11568)).Value * gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11572)).Value < gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11576)).Value Then
+                        gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11584)).Value = ResourceReader.ReadDouble(11588)
                     End If
                 End If
-                amount = CDbl(DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11596)).Value * DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11600)).Value)
+                amount = CDbl(gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11596)).Value * gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11600)).Value)
                 If chkDiscAmount.Checked Then
-                    DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11604)).Value = amount - DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11608)).Value
+                    gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11604)).Value = amount - gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11608)).Value
                 Else
-                    discount = CDbl(amount * DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11612)).Value / ResourceReader.ReadInt32(11616))
-                    DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11620)).Value = amount - discount
+                    discount = CDbl(amount * gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11612)).Value / ResourceReader.ReadInt32(11616))
+                    gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11620)).Value = amount - discount
                 End If
                 ' Totals are refreshed only after the row's net amount is written, so they include
                 ' this edit.
@@ -51,18 +51,18 @@ Partial Public Class frmCashDetail
 
             ' This offset always subtracts a fixed discount, whatever chkDiscAmount says.
             Case 3
-                amount3 = CDbl(DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11624)).Value * DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11628)).Value)
-                If DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11632)).Value > amount3 Then
-                    DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11640)).Value = ResourceReader.ReadDouble(11644)
+                amount3 = CDbl(gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11624)).Value * gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11628)).Value)
+                If gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11632)).Value > amount3 Then
+                    gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11640)).Value = ResourceReader.ReadDouble(11644)
                 End If
-                DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11652)).Value = amount3 - DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11656)).Value
+                gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11652)).Value = amount3 - gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11656)).Value
                 CalculateCashDetail()
 
             ' This offset always applies the rate-based discount, whatever chkDiscAmount says.
             Case 4
-                amount4 = CDbl(DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11660)).Value * DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11664)).Value)
-                discount4 = CDbl(amount4 * DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11668)).Value / ResourceReader.ReadInt32(11672))
-                DetailGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11676)).Value = amount4 - discount4
+                amount4 = CDbl(gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11660)).Value * gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11664)).Value)
+                discount4 = CDbl(amount4 * gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11668)).Value / ResourceReader.ReadInt32(11672))
+                gridViewHis.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(11676)).Value = amount4 - discount4
                 CalculateCashDetail()
         End Select
 
@@ -71,18 +71,18 @@ Partial Public Class frmCashDetail
     Private Sub HandleCellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DetailGrid.CellClick
         Select Case e.ColumnIndex
             Case ResourceReader.ReadInt32(11680)
-                Me.ValidateEntryCode(DetailGrid.Columns(e.ColumnIndex).Name)
-                Dim flag2 As Boolean = txtItemCode.Focus()
+                Me.ValidateEntryCode(gridViewHis.Columns(e.ColumnIndex).Name)
+                Dim flag2 As Boolean = txtCode.Focus()
         End Select
     End Sub
 
     Private Sub ValidateEntryCode(ByVal code As String)
         If code = StringTable2.GetString(9452) Then
             ' The grid's current row is removed, which may differ from the clicked row index.
-            DetailGrid.Rows.Remove(DetailGrid.CurrentRow)
+            gridViewHis.Rows.Remove(gridViewHis.CurrentRow)
             CalculateCashDetail()
         End If
-        Dim flag2 As Boolean = txtItemCode.Focus()
+        Dim flag2 As Boolean = txtCode.Focus()
     End Sub
 
 End Class

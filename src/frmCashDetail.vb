@@ -28,7 +28,7 @@ Partial Public Class frmCashDetail
             Case Keys.F2
                 Call ValidateEntryCode("")
             Case Keys.F5
-                Call BuildCashDetailReport()
+                Call SaveCashDetailClick(sender, e)
             Case Keys.F7
                 Me.Close()
         End Select
@@ -44,7 +44,7 @@ Partial Public Class frmCashDetail
         ' Settings must be loaded before LastPosition is read and before PopulateCashDetail runs.
         Call DatabaseModule.LoadSettings()
         _flags = RecordStore.Product.LastPosition
-        Call FillCashDetail()
+        Call PopulateCashDetail()
         Panel1.Visible = False
         Panel2.Visible = False
         _hasPendingChanges = DatabaseModule.IsDataLoaded
@@ -56,7 +56,7 @@ Partial Public Class frmCashDetail
             Dim frmcshmain As frmCashMain = My.Forms.frmCashMain
             ' frmCashMain needs a focused row whose first column holds a numeric id, or the
             ' conversion throws.
-            _savedId = CLng(CStr(frmcshmain.GrdList.GetRowCellValue(frmcshmain.GrdList.FocusedRowHandle, frmcshmain.GrdList.Columns(0))))
+            _savedId = CLng(CStr(frmcshmain.GridView1.GetRowCellValue(frmcshmain.GridView1.FocusedRowHandle, frmcshmain.GridView1.Columns(0))))
             frmcshmain = Nothing
             Me.BringToFront()
         End If

@@ -603,6 +603,10 @@ Partial Class frmCashMain
         Me.Name = "frmCashMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "frmCashMain"
+        '
+        'The cash window reads the list's grid view under this name
+        '
+        Me.GridView1 = Me.GrdList
         Me.Mtb_Main.ResumeLayout(False)
         Me.StatusPanel.ResumeLayout(False)
         Me.StatusPanel.PerformLayout()

@@ -1,0 +1,80 @@
+''' <summary>
+''' The names under which the cash window's pieces reach its one item grid, its code and count
+''' boxes and its own procedures, each returning or calling the one in use.
+''' </summary>
+Partial Public Class frmCashDetail
+
+    Friend ReadOnly Property dgItem As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property dgv As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property dgvCashDetail As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property dgvDetail As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property dgvItems As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property grdCashDetail As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property grdDetail As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property grdDetails As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property gridViewHis As DevComponents.DotNetBar.Controls.DataGridViewX
+        Get
+            Return DetailGrid
+        End Get
+    End Property
+
+    Friend ReadOnly Property txtCode As System.Windows.Forms.TextBox
+        Get
+            Return txtItemCode
+        End Get
+    End Property
+
+    Friend ReadOnly Property txtCount As System.Windows.Forms.TextBox
+        Get
+            Return txtItemCount
+        End Get
+    End Property
+
+    Private Sub PopulateCashDetail()
+        FillCashDetail()
+    End Sub
+
+    Private Sub SaveCashDetailClick(ByVal sender As Object, ByVal e As EventArgs)
+        BuildCashDetailReport()
+    End Sub
+End Class
