@@ -7,7 +7,7 @@ Partial Public Class frmCustomer
 #Region "Method"
 
     ''' <summary>
-    ''' Builds the query in one of three forms, loads it into dgvData, then sets the count label
+    ''' Builds the query in one of three forms, loads it into gcElgants, then sets the count label
     ''' and the column captions and visibility. The two optional arguments choose the form, so a
     ''' call with no arguments takes the non-initialize branch.
     ''' </summary>
@@ -29,25 +29,25 @@ Partial Public Class frmCustomer
                 vArray = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(36888))
                 vArray(ResourceReader.ReadInt32(36892)) = DatabaseModule.SqlText
                 vArray(ResourceReader.ReadInt32(36896)) = StringTable2.GetString(66716)
-                vArray(ResourceReader.ReadInt32(36900)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36900)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36904)) = StringTable2.GetString(28785)
-                vArray(ResourceReader.ReadInt32(36908)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36908)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36912)) = StringTable2.GetString(28848)
-                vArray(ResourceReader.ReadInt32(36916)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36916)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36920)) = StringTable2.GetString(66777)
-                vArray(ResourceReader.ReadInt32(36924)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36924)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36928)) = StringTable2.GetString(37719)
-                vArray(ResourceReader.ReadInt32(36932)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36932)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36936)) = StringTable2.GetString(37819)
-                vArray(ResourceReader.ReadInt32(36940)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36940)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36944)) = StringTable2.GetString(37880)
-                vArray(ResourceReader.ReadInt32(36948)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36948)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36952)) = StringTable2.GetString(37933)
-                vArray(ResourceReader.ReadInt32(36956)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36956)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36960)) = StringTable2.GetString(37988)
-                vArray(ResourceReader.ReadInt32(36964)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36964)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36968)) = StringTable2.GetString(28968)
-                vArray(ResourceReader.ReadInt32(36972)) = Holder045.Run(txtSearch)
+                vArray(ResourceReader.ReadInt32(36972)) = Holder045.Run(CurrentCompany)
                 vArray(ResourceReader.ReadInt32(36976)) = StringTable2.GetString(66842)
                 DatabaseModule.SqlText = SharedHolder031.Invoke(vArray)
             Else
@@ -66,13 +66,13 @@ Partial Public Class frmCustomer
             rs = ProtectedSelfHolder095.Run(DatabaseModule.Command)
             dt = SelfHolder137.Invoke()
             PasswordPolicy.Run(dt, rs)
-            GridBinder.Run(dgvData, dt)
-            Dim countLabel As Label = lblRecordCount
+            GridBinder.Run(gcElgants, dt)
+            Dim countLabel As Label = lblCount
             Dim prefix As String = StringTable2.GetString(29531)
             count = DiscountRules.Run(CommentHolder.Run(dt))
             ModuleHolder.Run(countLabel, InstanceHolder095.Invoke(prefix, SelfHolder062.Invoke(count, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             InstanceHolder062.Run(dt)
-            gridView = GridView1
+            gridView = gvElgants
             ' This runs after GridBinder so the columns looked up by index and by name come from
             ' dt.
             ProtectedSelfHolder090.Run(Holder1032.Run(UnitHolder.Run(gridView), ResourceReader.ReadInt32(36984)), StringTable2.GetString(14184))
@@ -95,7 +95,7 @@ Partial Public Class frmCustomer
         End Try
         ' This sits outside the Try, so it also runs after a failed load once the error has been
         ' handled.
-        Holder114.Run(txtSearch)
+        Holder114.Run(CurrentCompany)
     End Sub
 #End Region
 End Class

@@ -102,8 +102,11 @@ Public Class clsDataBase
             Return CLng(DatabaseModule.Command.ExecuteScalar + 1)
         End If
     End Function
-    ''' <summary>RecordCount under the name the received list calls it by.</summary>
+    ''' <summary>RecordCount under the names the received list and the customer window call it by.</summary>
     Public Function GetRowCount(ByVal Sql As String) As Long
+        Return RecordCount(Sql)
+    End Function
+    Public Function RunCount(ByVal Sql As String) As Long
         Return RecordCount(Sql)
     End Function
     Public Function RecordCount(ByVal Sql As String) As Long

@@ -18,13 +18,13 @@ Partial Public Class frmCustomer
         Else
             If txtNameEnglish.Text.ToLower() <> LCase(txtNameEnglish.Tag) Then
                 DatabaseModule.SqlText = "" & Trim(txtNameEnglish.Text).Replace("'", "''") & ""
-                If _dataBase.RecordCount(DatabaseModule.SqlText) > 0 Then
+                If _dataBase.RunCount(DatabaseModule.SqlText) > 0 Then
                     Dim result As DialogResult = MessageBox.Show("" & Trim(txtNameEnglish.Text) & "", "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     txtNameEnglish.Focus()
                     Exit Sub
                 End If
             End If
-            SaveCustomer(sender, e)
+            SaveCustomer()
         End If
 
     End Sub

@@ -20,32 +20,32 @@ Partial Public Class frmCustomer
         ' Only this branch clears the entry fields. The other branch leaves entered values in
         ' place and changes only control flags.
         If If(enabled, 1, 0) = ConstantTable.GetValue(38836) Then
-            SlotHolder075.Invoke(txtCustomerName, "")
-            SlotHolder075.Invoke(txtAddress, "")
-            SlotHolder075.Invoke(txtTelephone, "")
-            SlotHolder075.Invoke(txtFacsimile, "")
+            SlotHolder075.Invoke(ctlCO_NAME, "")
+            SlotHolder075.Invoke(ctlCO_ADDRESS, "")
+            SlotHolder075.Invoke(ctlCO_PHONE, "")
+            SlotHolder075.Invoke(ctlCO_FAX, "")
             ' Email, website, registration number and mobile are reset through Holder114 with no
             ' value, not set to an empty string like the other fields.
-            Holder114.Invoke(txtEmail)
+            Holder114.Invoke(ctlCO_EMAIL)
             Holder114.Invoke(ctlCO_WEBSITE)
             Holder114.Invoke(ctlCO_REG_NO)
             SlotHolder075.Invoke(ctlCO_DESIGNATION, "")
-            SlotHolder075.Invoke(txtContactPerson, "")
+            SlotHolder075.Invoke(ctlCO_CONTACT_PERSON, "")
             Holder114.Invoke(ctlCO_CONTACT_MOBILE)
             SlotHolder075.Invoke(ctlCO_REMARKS, "")
             SlotHolder075.Invoke(ctlCO_LOGO, "")
             SlotHolder075.Invoke(ctlCO_ICON, "")
             SlotHolder052.Invoke(FINavigator, ConstantTable.GetValue(38840) <> 0)
             Holder029.Invoke(FINavigator, ConstantTable.GetValue(38844) <> 0)
-            Holder029.Invoke(txtCustomerName, ConstantTable.GetValue(38848) <> 0)
-            Holder029.Invoke(txtAddress, ConstantTable.GetValue(38852) <> 0)
-            Holder029.Invoke(txtTelephone, ConstantTable.GetValue(38856) <> 0)
-            Holder029.Invoke(txtFacsimile, ConstantTable.GetValue(38860) <> 0)
-            Holder029.Invoke(txtEmail, ConstantTable.GetValue(38864) <> 0)
+            Holder029.Invoke(ctlCO_NAME, ConstantTable.GetValue(38848) <> 0)
+            Holder029.Invoke(ctlCO_ADDRESS, ConstantTable.GetValue(38852) <> 0)
+            Holder029.Invoke(ctlCO_PHONE, ConstantTable.GetValue(38856) <> 0)
+            Holder029.Invoke(ctlCO_FAX, ConstantTable.GetValue(38860) <> 0)
+            Holder029.Invoke(ctlCO_EMAIL, ConstantTable.GetValue(38864) <> 0)
             Holder029.Invoke(ctlCO_WEBSITE, ConstantTable.GetValue(38868) <> 0)
             Holder029.Invoke(ctlCO_REG_NO, ConstantTable.GetValue(38872) <> 0)
             Holder029.Invoke(ctlCO_DESIGNATION, ConstantTable.GetValue(38876) <> 0)
-            Holder029.Invoke(txtContactPerson, ConstantTable.GetValue(38880) <> 0)
+            Holder029.Invoke(ctlCO_CONTACT_PERSON, ConstantTable.GetValue(38880) <> 0)
             Holder029.Invoke(ctlCO_CONTACT_MOBILE, ConstantTable.GetValue(38884) <> 0)
             Holder029.Invoke(ctlCU_OPENING, ConstantTable.GetValue(38888) <> 0)
             ' The opening balance field gets this appearance call only here; the other branch
@@ -56,15 +56,15 @@ Partial Public Class frmCustomer
             Holder029.Invoke(ctlCO_LOGO, ConstantTable.GetValue(38904) <> 0)
             Holder029.Invoke(ctlCO_ICON, ConstantTable.GetValue(38908) <> 0)
         Else
-            Holder029.Invoke(txtCustomerName, ConstantTable.GetValue(38912) <> 0)
-            Holder029.Invoke(txtAddress, ConstantTable.GetValue(38916) <> 0)
-            Holder029.Invoke(txtTelephone, ConstantTable.GetValue(38920) <> 0)
-            Holder029.Invoke(txtFacsimile, ConstantTable.GetValue(38924) <> 0)
-            Holder029.Invoke(txtEmail, ConstantTable.GetValue(38928) <> 0)
+            Holder029.Invoke(ctlCO_NAME, ConstantTable.GetValue(38912) <> 0)
+            Holder029.Invoke(ctlCO_ADDRESS, ConstantTable.GetValue(38916) <> 0)
+            Holder029.Invoke(ctlCO_PHONE, ConstantTable.GetValue(38920) <> 0)
+            Holder029.Invoke(ctlCO_FAX, ConstantTable.GetValue(38924) <> 0)
+            Holder029.Invoke(ctlCO_EMAIL, ConstantTable.GetValue(38928) <> 0)
             Holder029.Invoke(ctlCO_WEBSITE, ConstantTable.GetValue(38932) <> 0)
             Holder029.Invoke(ctlCO_REG_NO, ConstantTable.GetValue(38936) <> 0)
             Holder029.Invoke(ctlCO_DESIGNATION, ConstantTable.GetValue(38940) <> 0)
-            Holder029.Invoke(txtContactPerson, ConstantTable.GetValue(38944) <> 0)
+            Holder029.Invoke(ctlCO_CONTACT_PERSON, ConstantTable.GetValue(38944) <> 0)
             Holder029.Invoke(ctlCO_CONTACT_MOBILE, ConstantTable.GetValue(38948) <> 0)
             Holder029.Invoke(ctlCU_OPENING, ConstantTable.GetValue(38952) <> 0)
             Holder029.Invoke(ctlPARENT_CUSTOMER, ConstantTable.GetValue(38956) <> 0)
@@ -96,15 +96,15 @@ Partial Public Class frmCustomer
         Dim ex As Exception
 
         ' Nothing happens unless the grid check passes.
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(dgvData))) = ConstantTable.GetValue(38992) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomer))) = ConstantTable.GetValue(38992) Then
         Else
             ' Rows whose value in this column equals the configured value are never deleted.
-            If ExpiryMonitor.Execute(Holder067.Invoke(GridView1, ProtectedSelfHolder115.Invoke(GridView1)(ConstantTable.GetValue(38996)), StringTable2.GetString(14184))) = ConstantTable.GetValue(39000) Then
+            If ExpiryMonitor.Execute(Holder067.Invoke(gvCustomer, ProtectedSelfHolder115.Invoke(gvCustomer)(ConstantTable.GetValue(38996)), StringTable2.GetString(14184))) = ConstantTable.GetValue(39000) Then
                 Exit Sub
             End If
-            Holder043.Invoke(dgvData)
-            lngCoId = ExpiryMonitor.Execute(Holder067.Invoke(GridView1, ProtectedSelfHolder115.Invoke(GridView1)(ConstantTable.GetValue(39004)), StringTable2.GetString(14184)))
-            sCoName = SharedHolder062.Execute(Holder067.Invoke(GridView1, ProtectedSelfHolder115.Invoke(GridView1)(ConstantTable.GetValue(39008)), StringTable2.GetString(27406)))
+            Holder043.Invoke(grdCustomer)
+            lngCoId = ExpiryMonitor.Execute(Holder067.Invoke(gvCustomer, ProtectedSelfHolder115.Invoke(gvCustomer)(ConstantTable.GetValue(39004)), StringTable2.GetString(14184)))
+            sCoName = SharedHolder062.Execute(Holder067.Invoke(gvCustomer, ProtectedSelfHolder115.Invoke(gvCustomer)(ConstantTable.GetValue(39008)), StringTable2.GetString(27406)))
             cmd = InstanceHolder095.Execute(StringTable2.GetString(73415), SlotHolder009.Execute(lngCoId), StringTable2.GetString(73809))
             ' Only the two usage checks are inside Try. A failure there reports the error and
             ' stops before the user is prompted.
@@ -140,15 +140,15 @@ Partial Public Class frmCustomer
                 SetControlsEnabled(ConstantTable.GetValue(39060) <> 0)
                 Holder029.Invoke(btnDELETE, ConstantTable.GetValue(39064) <> 0)
                 SlotHolder052.Invoke(btnDELETE, ConstantTable.GetValue(39068) <> 0)
-                BarcodeLabels.Invoke(GridView1, ProtectedSelfHolder041.Invoke(GridView1))
+                BarcodeLabels.Invoke(gvCustomer, ProtectedSelfHolder041.Invoke(gvCustomer))
             End If
         End If
     End Sub
 
     Private Sub StartEditing(sender As Object, e As EventArgs) Handles cmdDelete.Click
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(dgvData))) = ConstantTable.GetValue(39072) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomer))) = ConstantTable.GetValue(39072) Then
         Else
-            Holder043.Invoke(dgvData)
+            Holder043.Invoke(grdCustomer)
             ' The handler runs before the controls switch to the editing state.
             HandleCustomerSave(ReportSourceResolver.Execute(sender), e)
             SetControlsEnabled(ConstantTable.GetValue(39076) <> 0)

@@ -141,7 +141,7 @@ Partial Public Class frmCustomer
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
-        dgvData.DataSource = LoadCustomers(True, 0)
+        grcCustomer.DataSource = LoadCustomerList(True, 0)
         ' Columns are set up again after rebinding because the new data source can change the
         ' column set.
         InitializeGridColumns()
@@ -150,32 +150,32 @@ Partial Public Class frmCustomer
 
     Private Sub frmCustomer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         InitializeGridView()
-        dgvData.DataSource = LoadCustomers(True, 0)
-        GridView1.ExpandAllGroups()
-        GridView1.OptionsView.ShowFooter = True
+        grcCustomer.DataSource = LoadCustomers(True, 0)
+        grvCustomerGroup.ExpandAllGroups()
+        grvCustomerGroup.OptionsView.ShowFooter = True
         ' Group footers stay visible whatever the group state, so the group sums remain on screen.
-        GridView1.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
+        grvCustomerGroup.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
 
         Dim colBalance As New GridColumn
         ' The column lookup runs after the data source is bound. If the bound list has no
         ' "Balance" field, Columns returns Nothing and the next line throws. The same holds for
         ' "Name".
-        colBalance = GridView1.Columns("Balance")
+        colBalance = grvCustomerGroup.Columns("Balance")
         colBalance.SummaryItem.SummaryType = SummaryItemType.Sum
         ' The footer sum is shown with two decimals and group separators, so a total of 1234.5
         ' appears as "1,234.50" under an English culture.
         colBalance.SummaryItem.DisplayFormat = "{0:n2}"
         colBalance.DisplayFormat.FormatType = FormatType.Numeric
         ' This adds a per-group sum of Balance on top of the grand total set on the column above.
-        Dim itemBalance As GridGroupSummaryItem = GridView1.GroupSummary.Add(SummaryItemType.Sum, "Balance")
+        Dim itemBalance As GridGroupSummaryItem = grvCustomerGroup.GroupSummary.Add(SummaryItemType.Sum, "Balance")
 
         Dim colName As New GridColumn
-        colName = GridView1.Columns("Name")
+        colName = grvCustomerGroup.Columns("Name")
         colName.SummaryItem.SummaryType = SummaryItemType.Count
         ' The resource text is used as a format string, so it must contain {0} for the name count
         ' to appear.
         colName.SummaryItem.DisplayFormat = ItemText("lblCountNumber", "System.Windows.Forms.Label.txt")
-        Dim itemName As GridGroupSummaryItem = GridView1.GroupSummary.Add(SummaryItemType.Count, "Name")
+        Dim itemName As GridGroupSummaryItem = grvCustomerGroup.GroupSummary.Add(SummaryItemType.Count, "Name")
 
         ' Edit and Delete are hidden from the moment the form loads.
         btnEdit.Visible = False

@@ -9,24 +9,24 @@ Partial Public Class frmCustomer
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public Sub GroupAllData()
-        GridView1.RefreshData()
-        GridView1.OptionsView.ShowFooter = True
-        GridView1.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
+        grvCUFM.RefreshData()
+        grvCUFM.OptionsView.ShowFooter = True
+        grvCUFM.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
         Dim colCustomer As New GridColumn
         ' The grid must have a CUFM_CODE column, or this returns Nothing and the next line fails.
-        colCustomer = GridView1.Columns("CUFM_CODE")
+        colCustomer = grvCUFM.Columns("CUFM_CODE")
         colCustomer.SummaryItem.SummaryType = SummaryItemType.Count
         ' With #,### a count of 1234 shows as "1,234".
         colCustomer.SummaryItem.DisplayFormat = "จำนวน {0:#,###}"
         ' Each call adds another count item to the group summaries.
-        Dim G_Customer As GridGroupSummaryItem = GridView1.GroupSummary.Add(SummaryItemType.Count, "CUFM_CODE")
+        Dim G_Customer As GridGroupSummaryItem = grvCUFM.GroupSummary.Add(SummaryItemType.Count, "CUFM_CODE")
         mnuGroup.Visible = False
         mnuUnGroup.Visible = True
     End Sub
     '----------------------------------------------------------------------------------------------------
     Private Sub SaveReportAndOpen(sender As Object, e As EventArgs)
         ' An empty grid makes the export do nothing, without opening a dialog.
-        If GridView1.RowCount = 0 Then
+        If grvCUFM.RowCount = 0 Then
         Else
             Dim dlgSave As New SaveFileDialog
             ' The search picture stays hidden while the export runs and is shown again afterwards.
@@ -35,7 +35,7 @@ Partial Public Class frmCustomer
                 With dlgSave
                     ' The older .xls format holds at most 65,536 rows per sheet, so it is offered
                     ' only for smaller grids.
-                    If GridView1.RowCount < 65536 Then
+                    If grvCUFM.RowCount < 65536 Then
                         .Filter = "Excel (2016) (*.xlsx)|*.xlsx|Excel (2003) (*.xls)|*.xls"
                     Else
                         .Filter = "Excel (2016) (*.xlsx)|*.xlsx"
@@ -47,9 +47,9 @@ Partial Public Class frmCustomer
                 End With
                 If dlgSave.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     If String.Compare(Strings.Right(dlgSave.FileName, 4), "", True) = 0 Then
-                        dgvData.ExportToXls(dlgSave.FileName)
+                        gcCUFM.ExportToXls(dlgSave.FileName)
                     Else
-                        dgvData.ExportToXlsx(dlgSave.FileName)
+                        gcCUFM.ExportToXlsx(dlgSave.FileName)
                     End If
                     ' This opens the file with whatever program Windows associates with its
                     ' extension.
@@ -65,7 +65,7 @@ Partial Public Class frmCustomer
     End Sub
     '----------------------------------------------------------------------------------------------------
     Private Sub ExportPrintableReport(sender As Object, e As EventArgs)
-        If GridView1.RowCount = 0 Then
+        If grvCUFM.RowCount = 0 Then
         Else
             picSearchCUFM.Visible = False
             Dim dlgSave As New SaveFileDialog
@@ -79,10 +79,10 @@ Partial Public Class frmCustomer
             If dlgSave.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 ' With AutoWidth off, columns keep their grid widths instead of being squeezed to
                 ' the page width.
-                GridView1.OptionsPrint.AutoWidth = False
+                grvCUFM.OptionsPrint.AutoWidth = False
                 Dim dlgSet As New PrintingSystem
                 Dim CpLink As New PrintableComponentLink(dlgSet)
-                CpLink.Component = dgvData
+                CpLink.Component = gcCUFM
                 ' The document must be built before it can be exported.
                 CpLink.CreateDocument()
                 CpLink.PrintingSystem.ExportToPdf(dlgSave.FileName)
@@ -147,11 +147,11 @@ Partial Public Class frmCustomer
     '----------------------------------------------------------------------------------------------------
     Private Sub ApplyCurrentRowSelection(sender As Object, e As EventArgs) Handles cmdLastSearch.Click
         ' With an empty grid the form stays open and DatabaseModule.UserName is left unchanged.
-        If TryCast(dgvData.MainView, GridView).RowCount = 0 Then
+        If TryCast(gcCUFM.MainView, GridView).RowCount = 0 Then
         Else
             ' The calling screen reads the first selected row's code from DatabaseModule.UserName
             ' after this form closes.
-            DatabaseModule.UserName = CStr(GridView1.GetRowCellValue(GridView1.GetSelectedRows()(0), "CUFM_CODE"))
+            DatabaseModule.UserName = CStr(grvCUFM.GetRowCellValue(grvCUFM.GetSelectedRows()(0), "CUFM_CODE"))
             Me.Close()
         End If
     End Sub

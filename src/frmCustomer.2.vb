@@ -6,7 +6,7 @@ Partial Public Class frmCustomer
 
     Private Sub InitializeGridView2()
 
-        Dim mainView As GridView = CType(dgvData.MainView, GridView)
+        Dim mainView As GridView = CType(grdBill.MainView, GridView)
 
         ' DefaultFont is shared, so this font applies to every DevExpress control in the
         ' application, not only these grids.
@@ -21,7 +21,7 @@ Partial Public Class frmCustomer
             .OptionsMenu.EnableColumnMenu = False
         End With
 
-        With GridView1
+        With DetailView
 
             .IndicatorWidth = 30
             .RowHeight = 30

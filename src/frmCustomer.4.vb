@@ -12,9 +12,9 @@ Partial Public Class frmCustomer
         Dim iRowHandle As Integer
         Dim dtCustomer As DataTable
 
-        Dim bCheck As Boolean = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(dgvData))) = ResourceReader.ReadInt32(37020)
+        Dim bCheck As Boolean = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomers))) = ResourceReader.ReadInt32(37020)
         If Not bCheck Then
-            lSelectedId = ExpiryMonitor.Execute(Holder067.Invoke(GridView1, ProtectedSelfHolder115.Invoke(GridView1)(ResourceReader.ReadInt32(37024)), StringTable2.GetString(14184)))
+            lSelectedId = ExpiryMonitor.Execute(Holder067.Invoke(gvCustomers, ProtectedSelfHolder115.Invoke(gvCustomers)(ResourceReader.ReadInt32(37024)), StringTable2.GetString(14184)))
             ' Stops with no message when either test holds, so the notice and the loading
             ' below are reached only for a selected id that passes both.
             bCheck = Holder011.Execute(lSelectedId) Or (If(lSelectedId > ResourceReader.ReadInt32(37028), 1, 0) = ResourceReader.ReadInt32(37032))
@@ -27,14 +27,14 @@ Partial Public Class frmCustomer
             If bCheck Then
                 SelfHolder112.Execute(StringTable2.GetString(67212), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(37040), MessageBoxButtons), CType(ResourceReader.ReadInt32(37044), MessageBoxIcon))
             Else
-                ' When chkNewEntry is checked, only txtCustomerID is touched and no record is read.
+                ' When chkNewEntry is checked, only txtId is touched and no record is read.
                 bCheck = TariffHolder.Invoke(chkNewEntry)
                 If bCheck Then
-                    Holder043.Invoke(txtCustomerID)
+                    Holder043.Invoke(txtId)
                 Else
                     ' The row handle is read again and tested on its own, so this branch stops
                     ' before any query runs if the grid has no usable row.
-                    iRowHandle = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(dgvData)))
+                    iRowHandle = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomers)))
                     bCheck = (If(iRowHandle > ResourceReader.ReadInt32(37048), 1, 0) = ResourceReader.ReadInt32(37052))
                     If bCheck Then
                         Exit Sub
@@ -42,7 +42,7 @@ Partial Public Class frmCustomer
 
                     ' The record id is kept in _customerId so it outlives this handler; the
                     ' query below is built from this field, not from the local lSelectedId.
-                    _customerId = ExpiryMonitor.Execute(Holder067.Invoke(GridView1, ProtectedSelfHolder115.Invoke(GridView1)(ResourceReader.ReadInt32(37056)), StringTable2.GetString(14184)))
+                    _customerId = ExpiryMonitor.Execute(Holder067.Invoke(gvCustomers, ProtectedSelfHolder115.Invoke(gvCustomers)(ResourceReader.ReadInt32(37056)), StringTable2.GetString(14184)))
                     SetControlsEnabled(ResourceReader.ReadInt32(37060) <> 0)
 
                     DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(67317), SlotHolder009.Execute(_customerId), StringTable2.GetString(68303))
@@ -57,8 +57,8 @@ Partial Public Class frmCustomer
 
                     ' Every field reads from the same row of dtCustomer, each by its own
                     ' column name.
-                    SlotHolder075.Invoke(txtCustomerID, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37072)), StringTable2.GetString(14163)))))
-                    ValueAssigner.Invoke(txtCustomerID, Holder045.Invoke(txtCustomerID))
+                    SlotHolder075.Invoke(txtId, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37072)), StringTable2.GetString(14163)))))
+                    ValueAssigner.Invoke(txtId, Holder045.Invoke(txtId))
                     SlotHolder075.Invoke(txtNameEngl, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37076)), StringTable2.GetString(32563)))))
                     ValueAssigner.Invoke(txtNameEngl, Holder045.Invoke(txtNameEngl))
                     SlotHolder075.Invoke(txtNameArab, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37080)), StringTable2.GetString(27406)))))
@@ -98,7 +98,7 @@ Partial Public Class frmCustomer
                     SlotHolder062.Invoke(DatabaseModule.Adapter)
                     ' _autoIdEnabled is reset only after a record has loaded in full.
                     _autoIdEnabled = ResourceReader.ReadInt32(37140) <> 0
-                    Holder043.Invoke(txtCustomerID)
+                    Holder043.Invoke(txtId)
                 End If
             End If
         End If

@@ -13,45 +13,45 @@ Partial Public Class frmCustomer
     Inherits XtraForm
 
     ''' <summary>
-    ''' Builds the customer columns on GridView1, then sets options on the grid's main view and
-    ''' on GridView1. Captions, field names and every setting come from StringTable2 and
+    ''' Builds the customer columns on CustomerView, then sets options on the grid's main view and
+    ''' on CustomerView. Captions, field names and every setting come from StringTable2 and
     ''' ResourceReader, so changing a column means changing those stored values.
     ''' </summary>
     Private Sub InitializeGridColumns()
         Dim column As GridColumn = SharedHolder129.Create()
-        CostCenters.Invoke(UnitHolder.Invoke(GridView1))
+        CostCenters.Invoke(UnitHolder.Invoke(CustomerView))
 
         ' Each block has the same order: get a column for a field name, set its caption, then its
         ' unbound type, then its visibility. The calls after this one act on the column returned
         ' here.
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(14184))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(14184))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(14184))
         ' CType to an enum does not check the value, so a stored integer outside UnboundColumnType
         ' is passed on unchanged.
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37300), UnboundColumnType))
-        Dim columnIndex As Integer = Holder036.Invoke(UnitHolder.Invoke(GridView1), column)
+        Dim columnIndex As Integer = Holder036.Invoke(UnitHolder.Invoke(CustomerView), column)
         ' Any nonzero stored integer shows the column; only zero hides it.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37304) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(14163))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(14163))
         SlotHolder145.Invoke(column, StringTable2.GetString(14163))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(43786))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37308), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37312) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(32563))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(32563))
         SlotHolder145.Invoke(column, StringTable2.GetString(32563))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(32590))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37316), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37320) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(27406))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(27406))
         SlotHolder145.Invoke(column, StringTable2.GetString(27406))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(27431))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37324), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37328) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(32635))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(32635))
         SlotHolder145.Invoke(column, StringTable2.GetString(32635))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(12258))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37332), UnboundColumnType))
@@ -66,13 +66,13 @@ Partial Public Class frmCustomer
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37344) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53461))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53461))
         SlotHolder145.Invoke(column, StringTable2.GetString(53461))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(67197))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37348), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37352) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53476))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53476))
         SlotHolder145.Invoke(column, StringTable2.GetString(53476))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(68393))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37356), UnboundColumnType))
@@ -85,13 +85,13 @@ Partial Public Class frmCustomer
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37368) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53512))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53512))
         SlotHolder145.Invoke(column, StringTable2.GetString(53512))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44533))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37372), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37376) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(68412))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(68412))
         SlotHolder145.Invoke(column, StringTable2.GetString(68412))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44430))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37380), UnboundColumnType))
@@ -103,13 +103,13 @@ Partial Public Class frmCustomer
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37392) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53590))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53590))
         SlotHolder145.Invoke(column, StringTable2.GetString(53590))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44375))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37396), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37400) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53628))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53628))
         SlotHolder145.Invoke(column, StringTable2.GetString(53628))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44755))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37404), UnboundColumnType))
@@ -122,7 +122,7 @@ Partial Public Class frmCustomer
         End If
 
         ' The grid's main view, treated as a GridView. The option settings below use it before
-        ' they turn to GridView1.
+        ' they turn to CustomerView.
         mainView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(dgvData))
         SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37420)))
         currentView = mainView
@@ -132,7 +132,7 @@ Partial Public Class frmCustomer
         TableOrders.Invoke(AppointmentHolder.Invoke(currentView), ResourceReader.ReadInt32(37436) <> 0)
         currentView = GridHolder4.Grid
 
-        targetView = GridView1
+        targetView = CustomerView
         ' Every font here uses the family from StringTable2 entry 538. Size and style are read
         ' separately for each appearance, so one appearance can change without affecting the
         ' others.

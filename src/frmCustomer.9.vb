@@ -12,19 +12,19 @@ Partial Public Class frmCustomer
         If SearchMode = True Then
             If CustomerId = 0 Then
                 DatabaseModule.SqlText = DatabaseModule.SqlText & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
-                      "" & AddSlashes(txtSearch.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
+                      "" & AddSlashes(txtSearchbyName.Text.Trim) & _
                       "" & RecordStore.Defaults.MasterCompanyId & ""
             Else
                 DatabaseModule.SqlText = DatabaseModule.SqlText & _
@@ -58,8 +58,8 @@ Partial Public Class frmCustomer
         End While
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
-        txtSearch.Text = ""
-        txtSearch.Focus()
+        txtSearchbyName.Text = ""
+        txtSearchbyName.Focus()
         lblRecordCount.Text = "" & Count & ""
         Return _customerTable
     End Function
