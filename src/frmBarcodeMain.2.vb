@@ -10,7 +10,7 @@ Partial Public Class frmBarcodeMain
     Friend WithEvents ElephantItem As DevComponents.DotNetBar.ButtonItem
 
     Private Sub ValidateInput(sender As Object, e As EventArgs)
-        Dim isDone As Boolean = Holder043.Invoke(txtSearch)
+        Dim isDone As Boolean = Holder043.Invoke(SearchBox)
     End Sub
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
@@ -52,13 +52,13 @@ Partial Public Class frmBarcodeMain
         AppFlags.StateFlag = Support.ConstantTable.ReadInt32(4712) <> 0
 
         ' Mode and source are set before the suggestion list is attached. The list is filled
-        ' completely before it is handed to txtSearch.
-        InstanceHolder059.Invoke(txtSearch, CType(Support.ConstantTable.ReadInt32(4716), AutoCompleteMode))
-        QuoteHolder2.Invoke(txtSearch, CType(Support.ConstantTable.ReadInt32(4720), AutoCompleteSource))
+        ' completely before it is handed to SearchBox.
+        InstanceHolder059.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4716), AutoCompleteMode))
+        QuoteHolder2.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4720), AutoCompleteSource))
 
         Dim suggestions As AutoCompleteStringCollection = SelfHolder126.InvokeStatic()
         Call LoadRecords(suggestions)
-        InstanceHolder124.Invoke(txtSearch, suggestions)
+        InstanceHolder124.Invoke(SearchBox, suggestions)
     End Sub
 
     Private Sub FillSelectionLists()
@@ -69,33 +69,33 @@ Partial Public Class frmBarcodeMain
         ' The start, end and step come from the table. If the step points away from the end, no
         ' items are added. A zero step never ends.
         For firstIndex As Integer = Support.ConstantTable.ReadInt32(4732) To Support.ConstantTable.ReadInt32(4740) Step Support.ConstantTable.ReadInt32(4736)
-            SlotHolder029.Invoke(InstanceHolder076.Invoke(BeginA5ComboBox), firstIndex)
+            SlotHolder029.Invoke(InstanceHolder076.Invoke(FirstCombo), firstIndex)
         Next
-        AppearanceHelper.Invoke(BeginA5ComboBox, Support.ConstantTable.ReadInt32(4744))
+        AppearanceHelper.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4744))
 
         For secondIndex As Integer = Support.ConstantTable.ReadInt32(4748) To Support.ConstantTable.ReadInt32(4756) Step Support.ConstantTable.ReadInt32(4752)
-            SlotHolder029.Invoke(InstanceHolder076.Invoke(BeginA7ComboBox), secondIndex)
+            SlotHolder029.Invoke(InstanceHolder076.Invoke(SecondCombo), secondIndex)
         Next
-        AppearanceHelper.Invoke(BeginA7ComboBox, Support.ConstantTable.ReadInt32(4760))
+        AppearanceHelper.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4760))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeStyleComboBox), StringTable2.GetString(6523))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeStyleComboBox), StringTable2.GetString(6550))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeStyleComboBox), StringTable2.GetString(6569))
-        AppearanceHelper.Invoke(BarcodeStyleComboBox, Support.ConstantTable.ReadInt32(4764))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6523))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6550))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6569))
+        AppearanceHelper.Invoke(ThirdCombo, Support.ConstantTable.ReadInt32(4764))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeBoxComboBox), StringTable2.GetString(6584))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeBoxComboBox), StringTable2.GetString(6609))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeBoxComboBox), StringTable2.GetString(6632))
-        AppearanceHelper.Invoke(BarcodeBoxComboBox, Support.ConstantTable.ReadInt32(4768))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6584))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6609))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6632))
+        AppearanceHelper.Invoke(FourthCombo, Support.ConstantTable.ReadInt32(4768))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeComboBox), StringTable2.GetString(6655))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeComboBox), StringTable2.GetString(6696))
-        AppearanceHelper.Invoke(BarcodeShapeComboBox, Support.ConstantTable.ReadInt32(4772))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeCombo), StringTable2.GetString(6655))
+        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeCombo), StringTable2.GetString(6696))
+        AppearanceHelper.Invoke(BarcodeShapeCombo, Support.ConstantTable.ReadInt32(4772))
 
         ' CByte throws OverflowException if the stored value is outside 0 to 255.
         ConfigLevel = CByte(Support.ConstantTable.ReadInt32(4776))
-        Holder029.Invoke(BeginA5ComboBox, Support.ConstantTable.ReadInt32(4780) <> 0)
-        Holder029.Invoke(BeginA7ComboBox, Support.ConstantTable.ReadInt32(4784) <> 0)
+        Holder029.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4780) <> 0)
+        Holder029.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4784) <> 0)
     End Sub
 
     ''' <summary>
@@ -103,12 +103,12 @@ Partial Public Class frmBarcodeMain
     ''' query.
     ''' </summary>
     Private Sub ConfigureAutoComplete()
-        InstanceHolder059.Invoke(txtSearch, CType(Support.ConstantTable.ReadInt32(4788), AutoCompleteMode))
-        QuoteHolder2.Invoke(txtSearch, CType(Support.ConstantTable.ReadInt32(4792), AutoCompleteSource))
+        InstanceHolder059.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4788), AutoCompleteMode))
+        QuoteHolder2.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4792), AutoCompleteSource))
 
         Dim suggestions As AutoCompleteStringCollection = SelfHolder126.InvokeStatic()
         Call LoadRecords(suggestions)
-        InstanceHolder124.Invoke(txtSearch, suggestions)
+        InstanceHolder124.Invoke(SearchBox, suggestions)
     End Sub
 
     Private Sub LoadRecords(suggestions As AutoCompleteStringCollection)

@@ -8,7 +8,7 @@ Partial Public Class frmBarcodeMain
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Appends rows to listBarcode rather than replacing them. With FilterCategory, a nonzero
+    ''' Appends rows to DGView rather than replacing them. With FilterCategory, a nonzero
     ''' LongSetting takes priority over the category combo.
     ''' </summary>
     Private Sub LoadBarcodeGrid(Optional ByVal FilterCategory As Boolean = False)
@@ -46,10 +46,10 @@ Partial Public Class frmBarcodeMain
             dr = DatabaseModule.Command.ExecuteReader()
             ' New rows start at the current row count, so existing rows are kept and new ones
             ' follow them.
-            i = listBarcode.RowCount
+            i = DGView.RowCount
 
             While dr.Read()
-                With listBarcode
+                With DGView
                     .Rows.Add(i)
                     .Rows(CInt(i)).Cells(0).Value = dr(StringTable2.GetString(8966))
                     .Rows(CInt(i)).Cells(1).Value = dr(StringTable2.GetString(8985))

@@ -4,17 +4,17 @@ Partial Class frmBarcodeMain
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub SetupResultsGrid()
-        ' Both calls act on listBarcode before any column is built, so they must stay ahead
+        ' Both calls act on DataGridViewX1 before any column is built, so they must stay ahead
         ' of the column additions below.
-        PageLayout.Invoke(Holder41.Invoke(Me.listBarcode))
-        NightjarHolder.Invoke(EquipmentHolder.Invoke(Me.listBarcode))
+        PageLayout.Invoke(Holder41.Invoke(Me.DataGridViewX1))
+        NightjarHolder.Invoke(EquipmentHolder.Invoke(Me.DataGridViewX1))
         Dim textColumn1 As DataGridViewTextBoxColumn = SlotHolder105.Create()
         Dim textColumn2 As DataGridViewTextBoxColumn = SlotHolder105.Create()
         Dim textColumn3 As DataGridViewTextBoxColumn = SlotHolder105.Create()
         Dim doubleColumn As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn = Holder129.Create()
         Dim integerColumn As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn = InstanceHolder137.Create()
         Dim buttonColumn As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn = ToolbarState.Create()
-        Dim gridColumns As DataGridViewColumnCollection = EquipmentHolder.Invoke(Me.listBarcode)
+        Dim gridColumns As DataGridViewColumnCollection = EquipmentHolder.Invoke(Me.DataGridViewX1)
         ' The column count and the six slot indices are read from consecutive stored values
         ' four bytes apart, matching the size of an Int32: 4996 holds the count and 5000 to
         ' 5020 hold the indices. The count must be at least six and the indices must all
@@ -71,7 +71,7 @@ Partial Class frmBarcodeMain
         Holder106.Invoke(buttonColumn, ResourceReader.ReadInt32(5076))
         OpeningBalance.Invoke(buttonColumn, ResourceReader.ReadInt32(5080) <> 0)
 
-        Dim grid As DevComponents.DotNetBar.Controls.DataGridViewX = Me.listBarcode
+        Dim grid As DevComponents.DotNetBar.Controls.DataGridViewX = Me.DataGridViewX1
         LedgerPosting.Invoke(grid, ResourceReader.ReadInt32(5084) <> 0)
         Holder024.Invoke(grid, ResourceReader.ReadInt32(5088) <> 0)
         ProtectedSelfHolder144.Invoke(grid, ResourceReader.ReadInt32(5092) <> 0)

@@ -27,13 +27,13 @@ Partial Public Class frmBarcodeMain
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
         ' The row count is taken before the grid changes. It serves both as the index the new row
         ' is expected to land at and as the value stored in that row's first cell.
-        rowCount = KestrelHolder.GetLimit(listBarcode)
+        rowCount = KestrelHolder.GetLimit(dgvMain)
         Dim hasRows As Boolean = InstanceHolder109.Invoke(DatabaseModule.Reader)
         condition = RavenHolder.Invoke(DatabaseModule.Reader)
         If condition Then
             found = ResourceReader.ReadInt32(5164) <> 0
             Dim firstIndex As Integer = ResourceReader.ReadInt32(5168)
-            lastIndex = KestrelHolder.GetLimit(listBarcode) - ResourceReader.ReadInt32(5172)
+            lastIndex = KestrelHolder.GetLimit(dgvMain) - ResourceReader.ReadInt32(5172)
             ' Each existing row's key cell is compared with the product just read. The first match
             ' flags the item as already in the sale and stops the scan.
             For index = firstIndex To lastIndex Step ResourceReader.ReadInt32(5192)
@@ -49,17 +49,17 @@ Partial Public Class frmBarcodeMain
                 If AppFlags.IsQuietMode Then
                     ' This early return skips the shared cleanup at the end, so the reader and
                     ' command are released here before leaving.
-                    If If(KestrelHolder.GetLimit(listBarcode) < ResourceReader.ReadInt32(5200), 1, 0) = ResourceReader.ReadInt32(5204) Then
+                    If If(KestrelHolder.GetLimit(dgvMain) < ResourceReader.ReadInt32(5200), 1, 0) = ResourceReader.ReadInt32(5204) Then
                         Dim answer As DialogResult = SelfHolder112.Execute(StringTable2.GetString(9079), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(5208), MessageBoxButtons), CType(ResourceReader.ReadInt32(5212), MessageBoxIcon))
                         ReaderCloser.Invoke(DatabaseModule.Reader)
                         SlotHolder062.Invoke(cmd)
-                        Holder114.Invoke(txtSearch)
-                        Dim focused As Boolean = Holder043.Invoke(txtSearch)
+                        Holder114.Invoke(Txt_ScanCode)
+                        Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
                         result = ResourceReader.ReadInt32(5216) <> 0
                         Return result
                     End If
                 End If
-                Dim rows As DataGridViewRowCollection = Holder41.Invoke(listBarcode)
+                Dim rows As DataGridViewRowCollection = Holder41.Invoke(dgvMain)
                 values = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(5220))
                 values(ResourceReader.ReadInt32(5224)) = rowCount
                 Dim newIndex As Integer = ProtectedSelfHolder130.Invoke(rows, values)
@@ -79,34 +79,34 @@ Partial Public Class frmBarcodeMain
         ' and the scan box is cleared and refocused for the next code.
         ReaderCloser.Invoke(DatabaseModule.Reader)
         SlotHolder062.Invoke(cmd)
-        SlotHolder075.Invoke(txtSearch, "")
-        Dim focusedAfter As Boolean = Holder043.Invoke(txtSearch)
+        SlotHolder075.Invoke(Txt_ScanCode, "")
+        Dim focusedAfter As Boolean = Holder043.Invoke(Txt_ScanCode)
         Return result
     End Function
 
     Private Sub HandleGridCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles listBarcode.CellClick
         Dim columnIndex As Integer = LineItemHolder.Invoke(e)
         If columnIndex = ResourceReader.ReadInt32(5252) Then
-            RemoveGridRow(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(listBarcode), LineItemHolder.Invoke(e))))
-            Dim focused As Boolean = Holder043.Invoke(txtSearch)
+            RemoveGridRow(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(dgvMain), LineItemHolder.Invoke(e))))
+            Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
         End If
     End Sub
 
     Private Sub RemoveGridRow(value As String)
         ' The current row is removed only when the passed cell value compares as required against
         ' the stored string.
-        If SlotHolder106.Execute(value, StringTable2.GetString(9452), ResourceReader.ReadInt32(5256) <> 0) = ResourceReader.ReadInt32(5260) Then LedgerEntryHolder.Invoke(Holder41.Invoke(listBarcode), InstanceHolder067.Invoke(listBarcode))
-        Dim focused As Boolean = Holder043.Invoke(txtSearch)
+        If SlotHolder106.Execute(value, StringTable2.GetString(9452), ResourceReader.ReadInt32(5256) <> 0) = ResourceReader.ReadInt32(5260) Then LedgerEntryHolder.Invoke(Holder41.Invoke(dgvMain), InstanceHolder067.Invoke(dgvMain))
+        Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
     End Sub
 
     Private Sub HandleKeyDownLookup(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(5264) Then
-            Dim found As Boolean = LookupBarcode(Holder45.Invoke(txtSearch))
+            Dim found As Boolean = LookupBarcode(Holder45.Invoke(Txt_ScanCode))
             ' A lookup started by key-down leaves no selection behind for a later key-press to
             ' reuse.
             DatabaseModule.UserName = ""
         End If
-        Dim focused As Boolean = Holder043.Invoke(txtSearch)
+        Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
     End Sub
 
     Private Sub HandleActionClick(sender As Object, e As EventArgs)
@@ -118,7 +118,7 @@ Partial Public Class frmBarcodeMain
 
     Private Sub HandleKeyPressInput(sender As Object, e As KeyPressEventArgs) Handles txtSearch.KeyPress
         ' Nothing happens when the scan box is empty or when its text passes the numeric test.
-        Dim condition As Boolean = SlotHolder106.Execute(SelfHolder042.Execute(Holder45.Invoke(txtSearch)), "", ResourceReader.ReadInt32(5268) <> 0) = ResourceReader.ReadInt32(5272) Or DoubleConverter.Execute(SelfHolder042.Execute(SelfHolder007.Execute(ReportExporter.Invoke(Holder45.Invoke(txtSearch))))) = ResourceReader.ReadDouble(5276)
+        Dim condition As Boolean = SlotHolder106.Execute(SelfHolder042.Execute(Holder45.Invoke(Txt_ScanCode)), "", ResourceReader.ReadInt32(5268) <> 0) = ResourceReader.ReadInt32(5272) Or DoubleConverter.Execute(SelfHolder042.Execute(SelfHolder007.Execute(ReportExporter.Invoke(Holder45.Invoke(Txt_ScanCode))))) = ResourceReader.ReadDouble(5276)
         If condition Then
         Else
             condition = InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(5284)
@@ -126,12 +126,12 @@ Partial Public Class frmBarcodeMain
                 LoginValidator.Invoke(e, ResourceReader.ReadInt32(5288) <> 0)
                 ' Three strings are stripped from the typed code before lookup, each as a separate
                 ' replace on the current text.
-                SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(txtSearch)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(5292), ResourceReader.ReadInt32(5296), CType(ResourceReader.ReadInt32(5300), CompareMethod)))
-                SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(txtSearch)), StringTable2.GetString(10647), "", ResourceReader.ReadInt32(5304), ResourceReader.ReadInt32(5308), CType(ResourceReader.ReadInt32(5312), CompareMethod)))
-                SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(txtSearch)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(5316), ResourceReader.ReadInt32(5320), CType(ResourceReader.ReadInt32(5324), CompareMethod)))
-                condition = LookupBarcode(Holder45.Invoke(txtSearch))
+                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(Txt_ScanCode)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(5292), ResourceReader.ReadInt32(5296), CType(ResourceReader.ReadInt32(5300), CompareMethod)))
+                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(Txt_ScanCode)), StringTable2.GetString(10647), "", ResourceReader.ReadInt32(5304), ResourceReader.ReadInt32(5308), CType(ResourceReader.ReadInt32(5312), CompareMethod)))
+                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(Txt_ScanCode)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(5316), ResourceReader.ReadInt32(5320), CType(ResourceReader.ReadInt32(5324), CompareMethod)))
+                condition = LookupBarcode(Holder45.Invoke(Txt_ScanCode))
                 If condition Then
-                    Holder114.Invoke(txtSearch)
+                    Holder114.Invoke(Txt_ScanCode)
                 Else
                     DatabaseModule.UserName = ""
                     ' The lookup reads IsLookupPending at its start to pick which query text to

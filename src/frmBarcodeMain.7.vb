@@ -20,7 +20,7 @@ Partial Public Class frmBarcodeMain
         ' handler.
         AppFlags.blnSearch = ResourceReader.ReadInt32(5380) <> 0
         DatabaseModule.UserName = ""
-        Dim blnFocused As Boolean = Holder043.Run(txtSearch)
+        Dim blnFocused As Boolean = Holder043.Run(txtItemCode)
     End Sub
 
     Private Sub PrintBarcodes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewButton.Click
@@ -32,7 +32,7 @@ Partial Public Class frmBarcodeMain
         Dim dtSettings As System.Data.DataTable
         ' When this test holds, the handler does nothing: no database read, no report and no panel
         ' switch.
-        Dim blnCheck As Boolean = (If(RoundingHolder.Run(Holder41.Run(listBarcode)) > ResourceReader.ReadInt32(5384), 1, 0) = ResourceReader.ReadInt32(5388))
+        Dim blnCheck As Boolean = (If(RoundingHolder.Run(Holder41.Run(grdPrintItem)) > ResourceReader.ReadInt32(5384), 1, 0) = ResourceReader.ReadInt32(5388))
         If blnCheck Then
         Else
             blnCheck = YewHolder.Run(DatabaseModule.Connection) = ResourceReader.ReadInt32(5392)
@@ -53,8 +53,8 @@ Partial Public Class frmBarcodeMain
             ' Every grid row is checked before anything is built. The first row whose cell is
             ' empty shows a message and ends the handler, so no layout is built and the panel
             ' stays as it was.
-            For intRow = ResourceReader.ReadInt32(5404) To KestrelHolder.GetLimit(listBarcode) - ResourceReader.ReadInt32(5408) Step ResourceReader.ReadInt32(5432)
-                blnCheck = OpalHolder.Invoke(CellValueReader.Run(InstanceHolder104.Run(InstanceHolder134.Run(NoddyHolder.Run(Holder41.Run(listBarcode), intRow)), ResourceReader.ReadInt32(5412))), "", ResourceReader.ReadInt32(5416) <> 0)
+            For intRow = ResourceReader.ReadInt32(5404) To KestrelHolder.GetLimit(grdPrintItem) - ResourceReader.ReadInt32(5408) Step ResourceReader.ReadInt32(5432)
+                blnCheck = OpalHolder.Invoke(CellValueReader.Run(InstanceHolder104.Run(InstanceHolder134.Run(NoddyHolder.Run(Holder41.Run(grdPrintItem), intRow)), ResourceReader.ReadInt32(5412))), "", ResourceReader.ReadInt32(5416) <> 0)
                 If blnCheck Then
                     ' The message shows intRow plus an offset, not the raw loop index.
                     Dim oResult As System.Windows.Forms.DialogResult = SelfHolder112.Invoke(InstanceHolder095.Invoke(StringTable2.GetString(10830), SelfHolder007.Invoke(intRow + ResourceReader.ReadInt32(5420)), StringTable2.GetString(10887)), StringTable2.GetString(3688), ResourceReader.ReadInt32(5424), ResourceReader.ReadInt32(5428))
@@ -68,19 +68,19 @@ Partial Public Class frmBarcodeMain
                     Case 0
                         oBarcodeA4 = Holder092.Invoke()
                         DateRangePicker.Run(oBarcodeA4)
-                        BankDeposits.Run(WRV, Holder0842.Run(oBarcodeA4))
+                        BankDeposits.Run(arvBarcode, Holder0842.Run(oBarcodeA4))
                     Case 1
                         oBarcodeHorseA5 = EpochHolder.Invoke()
                         DateRangePicker.Run(oBarcodeHorseA5)
-                        BankDeposits.Run(WRV, Holder0842.Run(oBarcodeHorseA5))
+                        BankDeposits.Run(arvBarcode, Holder0842.Run(oBarcodeHorseA5))
                     Case 2
                         oBarcodeHorseA7 = SelfHolder099.Invoke()
                         DateRangePicker.Run(oBarcodeHorseA7)
-                        BankDeposits.Run(WRV, Holder0842.Run(oBarcodeHorseA7))
+                        BankDeposits.Run(arvBarcode, Holder0842.Run(oBarcodeHorseA7))
                     Case 3
                         oBarcodeElephantA7 = CourierHolder2.Invoke()
                         DateRangePicker.Run(oBarcodeElephantA7)
-                        BankDeposits.Run(WRV, Holder0842.Run(oBarcodeElephantA7))
+                        BankDeposits.Run(arvBarcode, Holder0842.Run(oBarcodeElephantA7))
                 End Select
             Catch ex As Exception
                 ' A failure while building a layout is only shown. Execution continues to the
@@ -88,7 +88,7 @@ Partial Public Class frmBarcodeMain
                 Dim oResult As System.Windows.Forms.DialogResult = SelfHolder112.Invoke(ConsignmentHolder.Run(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
             End Try
             ' This runs after the Try whether or not building the layout failed.
-            LabelPrinter2.Run(STC1, btnPrint)
+            LabelPrinter2.Run(pnlMain, btnPrint)
         End If
     End Sub
 
@@ -109,7 +109,7 @@ Partial Public Class frmBarcodeMain
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5464) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5468) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5472) <> 0)
-        LabelPrinter2.Run(STC1, txtSearch)
+        LabelPrinter2.Run(pnlMain, txtBarcode)
     End Sub
 
     Private Sub ConfigureSecondMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA5Horse.Click
@@ -131,7 +131,7 @@ Partial Public Class frmBarcodeMain
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5508) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5512) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5516) <> 0)
-        LabelPrinter2.Run(STC1, txtSearch)
+        LabelPrinter2.Run(pnlMain, txtBarcode)
     End Sub
 
     Private Sub ConfigureThirdMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA7Horse.Click
@@ -146,7 +146,7 @@ Partial Public Class frmBarcodeMain
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5536) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5540) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5544) <> 0)
-        LabelPrinter2.Run(STC1, txtSearch)
+        LabelPrinter2.Run(pnlMain, txtBarcode)
     End Sub
 
     Private Sub ConfigureFourthMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA7Elephant.Click
@@ -164,16 +164,16 @@ Partial Public Class frmBarcodeMain
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5580) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5584) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5588) <> 0)
-        LabelPrinter2.Run(STC1, txtSearch)
+        LabelPrinter2.Run(pnlMain, txtBarcode)
     End Sub
 
     Private Sub RefreshBarcodeGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemLoadData.Click
         SetupResultsGrid()
-        Dim colTarget As System.Windows.Forms.DataGridViewColumn = InstanceHolder035.Run(EquipmentHolder.Run(listBarcode), StringTable2.GetString(9452))
+        Dim colTarget As System.Windows.Forms.DataGridViewColumn = InstanceHolder035.Run(EquipmentHolder.Run(grdPrintItem), StringTable2.GetString(9452))
         Holder106.Run(colTarget, ResourceReader.ReadInt32(5592))
         colTarget = DataGridViewColumnHolder.Column
         LoadBarcodeGrid(ResourceReader.ReadInt32(5596) <> 0)
-        LabelPrinter2.Run(STC1, txtSearch)
+        LabelPrinter2.Run(pnlMain, txtBarcode)
     End Sub
 
     Private Sub ApplyFormSettingsOnShown(ByVal sender As System.Object, ByVal e As System.EventArgs)

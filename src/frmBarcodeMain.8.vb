@@ -9,7 +9,7 @@ Partial Public Class frmBarcodeMain
 
    Private Sub SaveBarcodesClick(sender As Object, e As EventArgs) Handles ItemSaveText.Click
        ' An empty grid would produce an empty file, so the export is skipped.
-       If listBarcode.RowCount = 0 Then Exit Sub
+       If dgvItemsList.RowCount = 0 Then Exit Sub
        Dim SD As New SaveFileDialog
        With SD
            .Filter = "Text Files (*.txt)|*.txt"
@@ -28,16 +28,16 @@ Partial Public Class frmBarcodeMain
        'This procedure creates a text output file using StreamWriter.
        Dim sSave As System.IO.TextWriter = System.IO.File.CreateText(fn)
        Try
-           For i = 0 To listBarcode.Rows.Count - 1
-               For j = 0 To listBarcode.Columns.Count - 1
+           For i = 0 To dgvItemsList.Rows.Count - 1
+               For j = 0 To dgvItemsList.Columns.Count - 1
                    ' The last column gets no trailing comma, so a line has exactly one field per
                    ' column.
-                   If j = listBarcode.Columns.Count - 1 Then
+                   If j = dgvItemsList.Columns.Count - 1 Then
                        ' Commas are removed from every value so that each line splits back into
                        ' the same fields on import.
-                       sSave.Write(Replace(CStr(listBarcode.Rows(i).Cells(j).Value), ",", ""))
+                       sSave.Write(Replace(CStr(dgvItemsList.Rows(i).Cells(j).Value), ",", ""))
                    Else
-                       sSave.Write(Replace(CStr(listBarcode.Rows(i).Cells(j).Value), ",", "") & ",")
+                       sSave.Write(Replace(CStr(dgvItemsList.Rows(i).Cells(j).Value), ",", "") & ",")
                    End If
                Next j
                sSave.WriteLine("")
@@ -77,7 +77,7 @@ Partial Public Class frmBarcodeMain
                    ColumnIndex += 1
                Next
                Dim rowindex As Integer
-               rowindex = listBarcode.Rows.Add(RowItem)
+               rowindex = dgvItemsList.Rows.Add(RowItem)
                ImportCount += 1
                If Support.AppFlags.IsQuietMode Then
                    ' The count is checked after the row is added, so exactly 50 rows are
@@ -110,19 +110,19 @@ Partial Public Class frmBarcodeMain
        End With
        If [OF].ShowDialog = System.Windows.Forms.DialogResult.OK Then
            SetupResultsGrid()
-           With listBarcode.Columns("ID")
+           With dgvItemsList.Columns("ID")
                .Width = 60
            End With
            ImportBarcodeFile([OF].FileName)
-           With listBarcode
+           With dgvItemsList
                .RowTemplate.MinimumHeight = 30
                .RowTemplate.Height = 30
                .ColumnHeadersHeight = 30
            End With
            ' The row template applies only to rows added later, so rows already imported are
            ' resized one by one.
-           For counter = 0 To listBarcode.Rows.Count - 1
-               row = listBarcode.Rows(counter)
+           For counter = 0 To dgvItemsList.Rows.Count - 1
+               row = dgvItemsList.Rows(counter)
                row.Height = 30
            Next
        End If
@@ -130,7 +130,7 @@ Partial Public Class frmBarcodeMain
    End Sub
    Private Sub ResetClick(sender As Object, e As EventArgs) Handles btnBack2Item.Click
        ConfigureAutoComplete()
-       txtSearch.Focus()
+       txtBarcode.Focus()
    End Sub
 
 End Class

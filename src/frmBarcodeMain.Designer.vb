@@ -768,6 +768,10 @@ Partial Class frmBarcodeMain
         Me.Name = "frmBarcodeMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Barcode"
+        '
+        'The label code reads the shape combo under this name
+        '
+        Me.BarcodeShapeCombo = Me.BarcodeShapeComboBox
         Me.MetroToolbar1.ResumeLayout(False)
         CType(Me.STC1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.STC1.ResumeLayout(False)
