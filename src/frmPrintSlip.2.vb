@@ -22,11 +22,11 @@ Partial Public Class frmPrintSlip
 
                 ' The offset maps SlipFormat to case 0 to 4. Any other value matches no case, so
                 ' the viewer stays empty at the new size.
-                Select Case RecordStore.Product.SlipFormat - ResourceReader.ReadInt32(86448)
+                Select Case RecordStore.Defaults.SlipFormat - ResourceReader.ReadInt32(86448)
                     Case 0
                         Dim reg As New arPrintSlip2Inch()
-                        If RecordStore.Product.DirectPrint Then
-                            Viewer.Document = reg.Document
+                        If RecordStore.Defaults.DirectPrint Then
+                            Viewer1.Document = reg.Document
                             reg.Run()
                             ' Both flags are stored as integers, and any nonzero value means True.
                             ' If Print throws, Close is skipped and the form stays open.
@@ -34,62 +34,62 @@ Partial Public Class frmPrintSlip
                             Me.Close()
                         Else
                             reg.Run()
-                            Viewer.Document = reg.Document
-                            Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86460)
+                            Viewer1.Document = reg.Document
+                            Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86460)
                         End If
 
                     Case 1
                         Dim reg As New arPrintSlip3Inch()
-                        If RecordStore.Product.DirectPrint Then
-                            Viewer.Document = reg.Document
+                        If RecordStore.Defaults.DirectPrint Then
+                            Viewer1.Document = reg.Document
                             reg.Run()
                             reg.Document.Print(ResourceReader.ReadInt32(86464) <> 0, ResourceReader.ReadInt32(86468) <> 0)
                             Me.Close()
                         Else
                             reg.Run()
-                            Viewer.Document = reg.Document
-                            Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86472)
+                            Viewer1.Document = reg.Document
+                            Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86472)
                         End If
 
                     Case 2
                         Dim reg As New PrintSlipReport()
-                        If RecordStore.Product.DirectPrint Then
-                            Viewer.Document = reg.Document
+                        If RecordStore.Defaults.DirectPrint Then
+                            Viewer1.Document = reg.Document
                             reg.Run()
                             reg.Document.Print(ResourceReader.ReadInt32(86476) <> 0, ResourceReader.ReadInt32(86480) <> 0)
                             Me.Close()
                         Else
                             reg.Run()
-                            Viewer.Document = reg.Document
-                            Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86484)
+                            Viewer1.Document = reg.Document
+                            Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86484)
                         End If
 
                     ' This builds the same report as case 2. Only the values read for printing and
                     ' zoom differ.
                     Case 3
                         Dim reg As New PrintSlipReport()
-                        If RecordStore.Product.DirectPrint Then
-                            Viewer.Document = reg.Document
+                        If RecordStore.Defaults.DirectPrint Then
+                            Viewer1.Document = reg.Document
                             reg.Run()
                             reg.Document.Print(ResourceReader.ReadInt32(86488) <> 0, ResourceReader.ReadInt32(86492) <> 0)
                             Me.Close()
                         Else
                             reg.Run()
-                            Viewer.Document = reg.Document
-                            Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86496)
+                            Viewer1.Document = reg.Document
+                            Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86496)
                         End If
 
                     Case 4
                         Dim reg As New arPrintSlip3InchFormal()
-                        If RecordStore.Product.DirectPrint Then
-                            Viewer.Document = reg.Document
+                        If RecordStore.Defaults.DirectPrint Then
+                            Viewer1.Document = reg.Document
                             reg.Run()
                             reg.Document.Print(ResourceReader.ReadInt32(86500) <> 0, ResourceReader.ReadInt32(86504) <> 0)
                             Me.Close()
                         Else
                             reg.Run()
-                            Viewer.Document = reg.Document
-                            Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86508)
+                            Viewer1.Document = reg.Document
+                            Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86508)
                         End If
 
                 End Select
@@ -99,8 +99,8 @@ Partial Public Class frmPrintSlip
 
                 Dim reg As New arCashReceiptTaxA4()
                 reg.Run()
-                Viewer.Document = reg.Document
-                Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86520)
+                Viewer1.Document = reg.Document
+                Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86520)
             End If
 
         Catch ex As Exception
@@ -143,8 +143,8 @@ Partial Public Class frmPrintSlip
 
         ' Each Insert shifts the later tools, so the separator position depends on the placeholder
         ' already being in place.
-        Viewer.Toolbar.Tools.Insert(ResourceReader.ReadInt32(86576), holder)
-        Viewer.Toolbar.Tools.Insert(ResourceReader.ReadInt32(86580), New DataDynamics.ActiveReports.Toolbar.Separator())
+        Viewer1.Toolbar.Tools.Insert(ResourceReader.ReadInt32(86576), holder)
+        Viewer1.Toolbar.Tools.Insert(ResourceReader.ReadInt32(86580), New DataDynamics.ActiveReports.Toolbar.Separator())
     End Sub
 
     ''' <summary>
@@ -159,30 +159,30 @@ Partial Public Class frmPrintSlip
                 AppFlags.PaperSizeIndex = ResourceReader.ReadInt32(86584)
                 Dim reg As New arCashReceiptTaxA4()
                 reg.Run()
-                Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86588)
-                Viewer.Document = reg.Document
+                Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86588)
+                Viewer1.Document = reg.Document
 
             ' This builds the same report as case 0. Only PaperSizeIndex and the zoom differ.
             Case 1
                 AppFlags.PaperSizeIndex = ResourceReader.ReadInt32(86592)
                 Dim reg As New arCashReceiptTaxA4()
                 reg.Run()
-                Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86596)
-                Viewer.Document = reg.Document
+                Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86596)
+                Viewer1.Document = reg.Document
 
             Case 2
                 AppFlags.PaperSizeIndex = ResourceReader.ReadInt32(86600)
                 Dim reg As New arCashReceiptTaxA5()
                 reg.Run()
-                Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86604)
-                Viewer.Document = reg.Document
+                Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86604)
+                Viewer1.Document = reg.Document
 
             Case 3
                 AppFlags.PaperSizeIndex = ResourceReader.ReadInt32(86608)
                 Dim reg As New arCashReceiptTax5x9()
                 reg.Run()
-                Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86612)
-                Viewer.Document = reg.Document
+                Viewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86612)
+                Viewer1.Document = reg.Document
 
         End Select
     End Sub

@@ -9,14 +9,14 @@ Partial Public Class frmPrintSlip
     Private Sub BuildPrintToolbar()
         ' Order matters: removing an item shifts later items down, so the next index counts from
         ' the already shortened list.
-        Viewer.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(86616))
-        Viewer.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(86620))
+        AxViewer1.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(86616))
+        AxViewer1.Toolbar.ToolStrip.Items.RemoveAt(ResourceReader.ReadInt32(86620))
         Dim saveButton As ToolStripButton = New ToolStripButton(StringTable2.GetString(84775))
-        Viewer.Toolbar.ToolStrip.Items.Add(saveButton)
+        AxViewer1.Toolbar.ToolStrip.Items.Add(saveButton)
         ' Without the image file the button keeps its text and shows no icon.
         If File.Exists(DatabaseModule.MessageText & StringTable2.GetString(84804)) Then saveButton.Image = Image.FromFile(DatabaseModule.MessageText & StringTable2.GetString(84804))
         AddHandler saveButton.Click, AddressOf ExportReportToPdf
-        With Viewer
+        With AxViewer1
             .TableOfContents.Enabled = (ResourceReader.ReadInt32(86624) <> 0)
         End With
     End Sub
@@ -27,16 +27,16 @@ Partial Public Class frmPrintSlip
         AppFlags.DefaultPrinter = ResourceReader.ReadInt32(86628)
         Dim newReport As arCashReceiptTaxA4 = New arCashReceiptTaxA4()
         newReport.Run()
-        Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86632)
-        Viewer.Document = newReport.Document
+        AxViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86632)
+        AxViewer1.Document = newReport.Document
     End Sub
 
     Private Sub PreviewCashReceiptCopy(sender As Object, e As EventArgs)
         AppFlags.DefaultPrinter = ResourceReader.ReadInt32(86636)
         Dim newReport As arCashReceiptTaxA4 = New arCashReceiptTaxA4()
         newReport.Run()
-        Viewer.ReportViewer.Zoom = ResourceReader.ReadSingle(86640)
-        Viewer.Document = newReport.Document
+        AxViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(86640)
+        AxViewer1.Document = newReport.Document
     End Sub
 
     Private Sub ExportReportToPdf(sender As Object, e As EventArgs)
@@ -63,7 +63,7 @@ Partial Public Class frmPrintSlip
 
             Else
 
-                pdfExport.Export(Viewer.Document, saveFileDialog.FileName)
+                pdfExport.Export(AxViewer1.Document, saveFileDialog.FileName)
                 ' Opens the file with the program Windows associates with PDF, only after the
                 ' export has written it.
                 System.Diagnostics.Process.Start(saveFileDialog.FileName)
