@@ -106,6 +106,18 @@ Public Class clsComboBoxData
 
     End Function
 
+    ''' <summary>
+    ''' PopulateComboBox (a table, its field and key) and UpdateComboBox (a query and its field) under
+    ''' the name the product window calls both by.
+    ''' </summary>
+    Public Sub FillCmbMaster(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, ByVal strFieldPK As String)
+        PopulateComboBox(cmbCtrl, strTable, strFieldName, strFieldPK)
+    End Sub
+
+    Public Sub FillCmbMaster(ByRef cmbCtrl As ComboBox, ByVal sql As String, ByVal strFieldName As String)
+        UpdateComboBox(cmbCtrl, sql, strFieldName)
+    End Sub
+
     Sub UpdateComboBox(ByRef cmbCtrl As ComboBox, ByVal sql As String, ByVal strFieldName As String)
         If DatabaseModule.Connection.State = ConnectionState.Closed Then
             DatabaseModule.Connection.Open()

@@ -10,6 +10,10 @@ Public Class clsDataBase
     Public Function SearchByDateBill_WithOBJ(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
         Return DataSetBound(Sql, strTable, DGV)
     End Function
+    ''' <summary>DataSetBound under the name the product window calls it by.</summary>
+    Public Function FillGrid(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
+        Return DataSetBound(Sql, strTable, DGV)
+    End Function
     Public Function DataSetBound(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
 
         Try
@@ -103,6 +107,7 @@ Public Class clsDataBase
         End If
     End Function
     ''' <summary>RecordCount under the names the received list and the customer window call it by.</summary>
+
     Public Function GetRowCount(ByVal Sql As String) As Long
         Return RecordCount(Sql)
     End Function

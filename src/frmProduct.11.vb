@@ -96,12 +96,12 @@ Partial Public Class frmProduct
             ' Both usage checks must pass before the user is asked to confirm. A count above the
             ' threshold, or any database error, ends the click with a message.
             Try
-                If _database.CheckDuplicateID(query) > ResourceReader.ReadInt32(91360) Then
+                If _database.GetRecordCount(query) > ResourceReader.ReadInt32(91360) Then
                     MessageBox.Show(StringTable2.GetString(73852) & productName & StringTable2.GetString(202273), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(91364), MessageBoxButtons), CType(ResourceReader.ReadInt32(91368), MessageBoxIcon))
                     Exit Sub
                 End If
                 query = StringTable2.GetString(202346) & CStr(productId) & StringTable2.GetString(189612)
-                If _database.CheckDuplicateID(query) > ResourceReader.ReadInt32(91372) Then
+                If _database.GetRecordCount(query) > ResourceReader.ReadInt32(91372) Then
                     MessageBox.Show(StringTable2.GetString(73852) & productName & StringTable2.GetString(202734), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(91376), MessageBoxButtons), CType(ResourceReader.ReadInt32(91380), MessageBoxIcon))
                     Exit Sub
                 End If
@@ -113,7 +113,7 @@ Partial Public Class frmProduct
             answer = CByte(MessageBox.Show(StringTable2.GetString(202809) & productName, StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(91392), MessageBoxButtons), CType(ResourceReader.ReadInt32(91396), MessageBoxIcon), CType(ResourceReader.ReadInt32(91400), MessageBoxDefaultButton)))
             If answer = ResourceReader.ReadInt32(91404) Then
                 query = StringTable2.GetString(202898) & CStr(productId)
-                If _database.DoSQL(query) Then
+                If _database.ExecuteQuery(query) Then
                     ReportContext.ActiveDocument.MessageForm.ShowDialog()
                     ' Lets pending window messages run once the dialog closes.
                     Application.DoEvents()

@@ -22,13 +22,13 @@ Partial Public Class frmProduct
             Dim strNewItem As String
             If _isEditing = True Then
                 cmbBrand.Text = String.Empty
-                _comboBoxData.PopulateComboBox(cmbBrand, DatabaseTableMaster.tbl_Products, strBrand, strProdID)
+                _comboBoxData.FillCmbMaster(cmbBrand, DatabaseTableMaster.tbl_Products, strBrand, strProdID)
                 ' Builds the entry for the edited product. For example, if strBrand is "Brand"
                 ' and _productId is 42, the entry is "Brand 42".
                 strNewItem = strBrand & " " & _productId
-                _comboBoxData.UpdateComboBox(cmbBrand, strNewItem, strBrand)
+                _comboBoxData.FillCmbMaster(cmbBrand, strNewItem, strBrand)
             Else
-                _comboBoxData.PopulateComboBox(cmbBrand, DatabaseTableMaster.tbl_Products, strBrand, strProdID)
+                _comboBoxData.FillCmbMaster(cmbBrand, DatabaseTableMaster.tbl_Products, strBrand, strProdID)
             End If
         End If
     End Sub
@@ -46,11 +46,11 @@ Partial Public Class frmProduct
             Dim strNewItem As String
             If _isEditing = True Then
                 cmbType.Text = String.Empty
-                _comboBoxData.PopulateComboBox(cmbType, DatabaseTableMaster.tbl_Products, strProduct, strProdID)
+                _comboBoxData.FillCmbMaster(cmbType, DatabaseTableMaster.tbl_Products, strProduct, strProdID)
                 strNewItem = strProduct & " " & _productId
-                _comboBoxData.UpdateComboBox(cmbType, strNewItem, strProduct)
+                _comboBoxData.FillCmbMaster(cmbType, strNewItem, strProduct)
             Else
-                _comboBoxData.PopulateComboBox(cmbType, DatabaseTableMaster.tbl_Products, strProduct, strProdID)
+                _comboBoxData.FillCmbMaster(cmbType, DatabaseTableMaster.tbl_Products, strProduct, strProdID)
             End If
         End If
     End Sub

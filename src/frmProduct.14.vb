@@ -229,7 +229,7 @@ Partial Public Class frmProduct
             DatabaseModule.SqlText = "SELECT COUNT(*) FROM tblProduct"
             ' The check is "more than 50", so a count of 50 still lets one more product be
             ' started, allowing up to 51.
-            If _database.CheckDuplicateID(DatabaseModule.SqlText) > 50 Then
+            If _database.GetRecordCount(DatabaseModule.SqlText) > 50 Then
                 Dim result As DialogResult = MessageBox.Show("You have reached the maximum number of items allowed in this version.", "Limit Reached", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return
             End If

@@ -20,33 +20,33 @@ Partial Public Class frmProduct
         Select Case e.KeyCode
             Case Keys.F2
                 If Not txtItemCode.ReadOnly Then
-                    HandleEnterKeyDown(sender, e)
+                    txtItemCodeKeyDown(sender, e)
                 End If
             Case Keys.F3
                 If Not txtBarCode.ReadOnly Then
-                    HandleEnterKeyDown(sender, e)
+                    txtBarCodeKeyDown(sender, e)
                 End If
             Case Keys.F5
                 If Not txtProductName.ReadOnly Then
-                    HandleEnterKeyDown(sender, e)
+                    txtProductNameKeyDown(sender, e)
                 End If
             Case Keys.F6
                 If Not txtSecondName.ReadOnly Then
-                    HandleEnterKeyDown(sender, e)
+                    txtSecondNameKeydown(sender, e)
                 End If
             Case Keys.F9
                 If Not txtItemAlias.ReadOnly Then
-                    HandleEnterKeyDown(sender, e)
+                    txtItemAliasKeydown(sender, e)
                 End If
             Case Keys.Delete
                 ' Delete acts only while CopyButton has focus, so pressing Delete inside a text
                 ' box edits its text instead of deleting the record.
                 If CopyButton.Focused Then
-                    HandleSaveClick(sender, e)
+                    btnDeleteClick(sender, e)
                 End If
             ' F10 has no read-only check and runs in any state.
             Case Keys.F10
-                Call BrowsePicture(sender, e)
+                Call PopulateItemImage()
 
         End Select
     End Sub

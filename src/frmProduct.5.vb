@@ -19,7 +19,7 @@ Partial Public Class frmProduct
             DatabaseModule.SqlText = DatabaseModule.SqlText & ")"
         End If
         Try
-            Dim recordCount As Long = _database.DataSetBound(DatabaseModule.SqlText, "Product", GridControl2)
+            Dim recordCount As Long = _database.FillGrid(DatabaseModule.SqlText, "Product", GridControl2)
             Label161.Text = "Total : " & recordCount.ToString("0") & " Record(s)"
             With GridView2
                 .Columns(0).Caption = "ID"

@@ -30,7 +30,7 @@ Partial Public Class frmProduct
         ' The image column is added only when the query returns at least one row, so an empty
         ' result gives a table without it. This runs the query once before the reader below
         ' runs it again.
-        If _database.CheckDuplicateID(Support.DatabaseModule.SqlText) > 0 Then
+        If _database.GetRecordCount(Support.DatabaseModule.SqlText) > 0 Then
             blnImages = True
             picProduct.Visible = Support.ConstantTable.GetValue(90180) <> 0
             picProduct.Enabled = Support.ConstantTable.GetValue(90184) <> 0

@@ -100,7 +100,7 @@ Partial Class frmProduct
         End If
 
         ' DirectCast throws if the main view is not a GridView.
-        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(GridControl2.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(GC.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
         ' DefaultFont is shared, so this changes the default font for every DevExpress appearance
         ' in the process, not just this grid.
         DevExpress.Utils.AppearanceObject.DefaultFont = New System.Drawing.Font("Tahoma", 9.0F)

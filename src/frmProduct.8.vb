@@ -45,9 +45,9 @@ Partial Public Class frmProduct
             txtPurchasePrice.Text = "" & Format(CDbl(CStr(row(StringTable2.GetString(9027)))), StringTable2.GetString(10638))
             ' The list is filled before its value is set, so the stored value has an item to match
             ' when it is selected.
-            _comboBoxData.PopulateComboBox(cbOpration, StringTable2.GetString(123050), StringTable2.GetString(18453), StringTable2.GetString(123037))
+            _comboBoxData.FillComboBox(cbOpration, StringTable2.GetString(123050), StringTable2.GetString(18453), StringTable2.GetString(123037))
             cbOpration.SelectedValue = "" & CStr(row(StringTable2.GetString(18453)))
-            _comboBoxData.PopulateComboBox(cbSecondOpration, StringTable2.GetString(200395), StringTable2.GetString(183478), StringTable2.GetString(183451))
+            _comboBoxData.FillComboBox(cbSecondOpration, StringTable2.GetString(200395), StringTable2.GetString(183478), StringTable2.GetString(183451))
             cbSecondOpration.SelectedValue = "" & CStr(row(StringTable2.GetString(183478)))
             txtOpeningStock.Text = "" & Format(CDbl(CStr(row(StringTable2.GetString(18495)))), StringTable2.GetString(10638))
             Me.Text = CStr(row(StringTable2.GetString(199473)))

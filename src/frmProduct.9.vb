@@ -25,7 +25,7 @@ Partial Public Class frmProduct
             If UCase(txtProduct.Text) <> UCase(txtProduct.Tag) Then
                 ' Single quotes are doubled so a code containing an apostrophe stays inside
                 ' the SQL string literal.
-                If _database.DuplicateName("Select P_ID From Sett1..tblProduct Where P_Code ='" & Replace(Trim(txtProductCode.Text), "'", "''") & "'") Then
+                If _database.RecordExists("Select P_ID From Sett1..tblProduct Where P_Code ='" & Replace(Trim(txtProductCode.Text), "'", "''") & "'") Then
                     ' Button2 is the default, so pressing Enter answers No and cancels the
                     ' save.
                     answer = MessageBox.Show("Product Code '" & Trim(txtProductCode.Text) & "' is already used by another product. Do you still want to save ?", "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
@@ -38,7 +38,7 @@ Partial Public Class frmProduct
                 DatabaseModule.SqlText = "Select NO=ISNULL(Sett1..tblProduct.P_ID,0) From Sett1..tblProduct Where Sett1..tblProduct .P_Name ='" & Replace(Trim(txtProduct.Text), "'", "''") & "'"
                 ' Unlike a reused code, a matching name cannot be overridden; any existing row
                 ' stops the save.
-                If _database.CheckDuplicateID(DatabaseModule.SqlText) > 0 Then
+                If _database.GetRecordCount(DatabaseModule.SqlText) > 0 Then
                     MessageBox.Show("Product '" & Trim(txtProduct.Text) & "' already exists !", "Product Master", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     txtProduct.Focus()
                     Exit Sub
