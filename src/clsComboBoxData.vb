@@ -6,6 +6,11 @@ Imports Support
 ''' </summary>
 Public Class clsComboBoxData
 
+    ''' <summary>PopulateComboBox under the name the cash window calls it by.</summary>
+    Public Sub FillComboBox(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing)
+        PopulateComboBox(cmbCtrl, strTable, strFieldName, strFieldPK)
+    End Sub
+
     Public Sub PopulateComboBox(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing)
         Dim myDatatable As DataTable
         Dim sql As String
@@ -100,6 +105,18 @@ Public Class clsComboBoxData
         Return intPK
 
     End Function
+
+    ''' <summary>
+    ''' PopulateComboBox (a table, its field and key) and UpdateComboBox (a query and its field) under
+    ''' the name the product window calls both by.
+    ''' </summary>
+    Public Sub FillCmbMaster(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, ByVal strFieldPK As String)
+        PopulateComboBox(cmbCtrl, strTable, strFieldName, strFieldPK)
+    End Sub
+
+    Public Sub FillCmbMaster(ByRef cmbCtrl As ComboBox, ByVal sql As String, ByVal strFieldName As String)
+        UpdateComboBox(cmbCtrl, sql, strFieldName)
+    End Sub
 
     Sub UpdateComboBox(ByRef cmbCtrl As ComboBox, ByVal sql As String, ByVal strFieldName As String)
         If DatabaseModule.Connection.State = ConnectionState.Closed Then

@@ -6,6 +6,14 @@ Imports Support
 ''' DatabaseModule.Command or Adapter, so one taken from there earlier is no longer current.
 ''' </summary>
 Public Class clsDataBase
+    ''' <summary>DataSetBound under the name the cash list's bill browse calls it by.</summary>
+    Public Function SearchByDateBill_WithOBJ(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
+        Return DataSetBound(Sql, strTable, DGV)
+    End Function
+    ''' <summary>DataSetBound under the name the product window calls it by.</summary>
+    Public Function FillGrid(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
+        Return DataSetBound(Sql, strTable, DGV)
+    End Function
     Public Function DataSetBound(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
 
         Try
@@ -98,8 +106,12 @@ Public Class clsDataBase
             Return CLng(DatabaseModule.Command.ExecuteScalar + 1)
         End If
     End Function
-    ''' <summary>RecordCount under the name the received list calls it by.</summary>
+    ''' <summary>RecordCount under the names the received list and the customer window call it by.</summary>
+
     Public Function GetRowCount(ByVal Sql As String) As Long
+        Return RecordCount(Sql)
+    End Function
+    Public Function RunCount(ByVal Sql As String) As Long
         Return RecordCount(Sql)
     End Function
     Public Function RecordCount(ByVal Sql As String) As Long
