@@ -28,6 +28,28 @@ Partial Friend NotInheritable Class ReportContext
                 Return Instance
             End Get
         End Property
+
+        ''' <summary>
+        ''' The quotation window under the names that the A401 and A402 layouts read their print
+        ''' options (Options, Params) and the current quotation (TheCurrentQuotation) by.
+        ''' </summary>
+        Friend ReadOnly Property Options As Global.BelriRia.frmQuotationDetail
+            Get
+                Return QuotationDetail
+            End Get
+        End Property
+
+        Friend ReadOnly Property Params As Global.BelriRia.frmQuotationDetail
+            Get
+                Return QuotationDetail
+            End Get
+        End Property
+
+        Friend ReadOnly Property TheCurrentQuotation As Global.BelriRia.frmQuotationDetail
+            Get
+                Return QuotationDetail
+            End Get
+        End Property
     End Class
 End Class
 End Namespace
