@@ -54,8 +54,8 @@ Partial Public Class arQuotationA4
         ' OverflowException under VB's default checked arithmetic.
         _pageNumber = _pageNumber + CInt(Support.ResourceReader.ReadInt32(168352))
         ' The test is strictly greater, so this branch is taken only once the count passes the
-        ' quotation grid's row count, not when it equals it.
-        If _pageNumber > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData) Then
+        ' configured row count, not when it equals it.
+        If _pageNumber > CInt(Globals.clsProduct.intCompanyDetailRowCount) Then
             eArgs.EOF = CBool(Support.ResourceReader.ReadInt32(168356))
             Exit Sub
         Else

@@ -15,7 +15,7 @@ Partial Public Class arQuotationA4
 
 		' Only 0 (A4) and 1 (Letter) are handled; any other PaperFormat leaves PaperKind as it
 		' was.
-		Select Case CInt(Support.ReportContext.ActiveDocument.QuotationDetail.cmbPaperSize.SelectedIndex)
+		Select Case CInt(Support.ReportContext.ActiveDocument.QuotationDetail.PaperFormat)
 			Case 0
 				PageSettings.PaperKind = Drawing.Printing.PaperKind.A4
 			Case 1
@@ -62,30 +62,30 @@ Partial Public Class arQuotationA4
 
 		Dim quotation As frmQuotationDetail = Support.ReportContext.ActiveDocument.QuotationDetail
 
-		txtDesignation.Text = Trim(CStr(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168392)).Value))
+		txtDesignation.Text = Trim(CStr(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168392)).Value))
 
 		' The remark is appended only when its cell is non-blank and ShowRemarks is set.
-		If Trim(CStr(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168396)).Value)) <> "" Then
-			If CBool(quotation.chkPrintDescription.Checked) Then
-				txtDesignation.Text = txtDesignation.Text & Support.StringTable2.GetString(130359) & Trim(CStr(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168412)).Value))
+		If Trim(CStr(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168396)).Value)) <> "" Then
+			If CBool(quotation.ShowRemarks) Then
+				txtDesignation.Text = txtDesignation.Text & Support.StringTable2.GetString(130359) & Trim(CStr(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168412)).Value))
 			End If
 		End If
 
-		txtQte.Text = Format(CDbl(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168416)).Value), Support.StringTable2.GetString(9062))
+		txtQte.Text = Format(CDbl(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168416)).Value), Support.StringTable2.GetString(9062))
 
-		txtUnite.Text = Trim(CStr(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168420)).Value))
+		txtUnite.Text = Trim(CStr(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168420)).Value))
 
-		txtPrixU.Text = Format(CDbl(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168424)).Value), Support.StringTable2.GetString(9062))
+		txtPrixU.Text = Format(CDbl(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168424)).Value), Support.StringTable2.GetString(9062))
 
-		If CBool(Support.ReportContext.ActiveDocument.QuotationDetail.optDiscountBaht.Checked) Then
-			txtRemise.Text = Format(CDbl(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168428)).Value), Support.StringTable2.GetString(9062))
+		If CBool(Support.ReportContext.ActiveDocument.QuotationDetail.DiscountAsAmount) Then
+			txtRemise.Text = Format(CDbl(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168428)).Value), Support.StringTable2.GetString(9062))
 		Else
 			' A percentage discount prints the raw cell value plus a suffix string, without the
 			' numeric format.
-			txtRemise.Text = CStr(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168432)).Value & Support.StringTable2.GetString(10647))
+			txtRemise.Text = CStr(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168432)).Value & Support.StringTable2.GetString(10647))
 		End If
 
-		txtPrixT.Text = Format(CDbl(quotation.dgvData.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168436)).Value), Support.StringTable2.GetString(9062))
+		txtPrixT.Text = Format(CDbl(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168436)).Value), Support.StringTable2.GetString(9062))
 
 		' Reparses the formatted line total, so the format string must give text that CDbl can
 		' read back.

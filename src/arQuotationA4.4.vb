@@ -10,32 +10,32 @@ Partial Public Class arQuotationA4
     ''' </summary>
     Private Sub PopulateQuotationFields(sender As Object, e As System.EventArgs) Handles ReportPageFooter.Format
         Dim fQuotationDetail As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
-        Me.txtTotalAmount.Text = Format(CDbl(fQuotationDetail.txtNetTotal.Text), StringTable2.GetString(9062))
+        Me.txtTotalAmount.Text = Format(CDbl(fQuotationDetail.txtTotalAmount.Text), StringTable2.GetString(9062))
         Me.txtDiscountAmount.Text = Format(CDbl(fQuotationDetail.txtDiscount.Text), StringTable2.GetString(9062))
         Me.txtNetAmount.Text = Format(CDbl(Me.txtTotalAmount.Text) - CDbl(Me.txtDiscountAmount.Text), StringTable2.GetString(9062))
         Me.lblReference.Text = StringTable2.GetString(295484) & fQuotationDetail.txtReference.Text & StringTable2.GetString(10647)
         Me.txtDiscountAmount.Text = Format(CDbl(fQuotationDetail.txtDiscount.Text), StringTable2.GetString(9062))
         Me.txtAdvance.Text = Format(CDbl(fQuotationDetail.txtAdvance.Text), StringTable2.GetString(9062))
-        Me.txtNetAmount.Text = Format(CDbl(fQuotationDetail.txtNetTotal.Text) - CDbl(Me.txtDiscountAmount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
+        Me.txtNetAmount.Text = Format(CDbl(fQuotationDetail.txtTotalAmount.Text) - CDbl(Me.txtDiscountAmount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
         Me.txtDeduction.Text = Format(CDbl(fQuotationDetail.txtDeductionAmount.Text), StringTable2.GetString(9062))
 
         ' The deduction is subtracted only for this quotation type. With total 1000, discount 100,
         ' advance 200 and deduction 50, the net is 650 here and 700 otherwise.
-        If fQuotationDetail.cboDocumentType.SelectedIndex = ResourceReader.ReadInt32(168444) Then
+        If fQuotationDetail.cboQuotationType.SelectedIndex = ResourceReader.ReadInt32(168444) Then
             ' Discount, advance and deduction are read back from their already formatted text, so
             ' they carry that format's rounding. The total comes from the unformatted source
             ' field.
-            Me.txtNetAmount.Text = Format(CDbl(fQuotationDetail.txtNetTotal.Text) - CDbl(Me.txtDiscountAmount.Text) - CDbl(Me.txtAdvance.Text) - CDbl(Me.txtDeduction.Text), StringTable2.GetString(9062))
+            Me.txtNetAmount.Text = Format(CDbl(fQuotationDetail.txtTotalAmount.Text) - CDbl(Me.txtDiscountAmount.Text) - CDbl(Me.txtAdvance.Text) - CDbl(Me.txtDeduction.Text), StringTable2.GetString(9062))
         Else
-            Me.txtNetAmount.Text = Format(CDbl(fQuotationDetail.txtNetTotal.Text) - CDbl(Me.txtDiscountAmount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
+            Me.txtNetAmount.Text = Format(CDbl(fQuotationDetail.txtTotalAmount.Text) - CDbl(Me.txtDiscountAmount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
         End If
 
         Me.txtAmountDue.Text = Format(CDbl(fQuotationDetail.txtAmountDue.Text), StringTable2.GetString(9062))
         ' The words are built from the amount due, not from the net amount.
         Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(CDbl(Me.txtAmountDue.Text)))
 
-        If fQuotationDetail.chkPrintRemark.Checked Then
-            Me.txtNotes.Text = "" & Trim(fQuotationDetail.txtRemark.Text.Replace(StringTable2.GetString(232), ""))
+        If fQuotationDetail.chkShowNotes.Checked Then
+            Me.txtNotes.Text = "" & Trim(fQuotationDetail.txtNotes.Text.Replace(StringTable2.GetString(232), ""))
         Else
             Me.txtNotes.Text = ""
         End If
@@ -62,7 +62,7 @@ Partial Public Class arQuotationA4
         End If
 
         If RecordStore.Product.ShowValidityDate Then
-            Me.lblValidityDate.Text = Format(fQuotationDetail.dtpDateDue.Value, StringTable2.GetString(22572))
+            Me.lblValidityDate.Text = Format(fQuotationDetail.dteValidity.Value, StringTable2.GetString(22572))
             Me.lblValidityDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(168476))
         End If
 
@@ -88,10 +88,10 @@ Partial Public Class arQuotationA4
 
         fQuotationDetail = QuotationDetailFormHolder067.QuotationDetailForm
 
-        If ReportContext.ActiveDocument.QuotationDetail.cboDocumentType.SelectedIndex = ResourceReader.ReadInt32(168536) Then
-            Me.lblDocumentTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationId.Text & StringTable2.GetString(10647)
+        If ReportContext.ActiveDocument.QuotationDetail.cboQuotationType.SelectedIndex = ResourceReader.ReadInt32(168536) Then
+            Me.lblDocumentTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
         Else
-            Me.lblDocumentTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationId.Text & StringTable2.GetString(10647)
+            Me.lblDocumentTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.QuotationDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)
         End If
     End Sub
 
