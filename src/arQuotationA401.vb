@@ -49,10 +49,10 @@ Partial Public Class arQuotationA401
 	''' </summary>
 	Private Sub OnFetchData(sender As Object, e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
 		_pageIndex = _pageIndex + Support.ResourceReader.ReadInt32(171528)
-		' Records that push _pageIndex past the quotation grid's row count get one visibility flag and
+		' Records that push _pageIndex past the limit from RowLimit get one visibility flag and
 		' the rest get another. Both flags are read from resources, so the condition alone does
 		' not say which rows are shown.
-		If _pageIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData) Then
+		If _pageIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Options.RowLimit) Then
 			Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(171532) <> 0)
 		Else
 			Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(171536) <> 0)
@@ -69,9 +69,9 @@ Partial Public Class arQuotationA401
 		Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171548)))
 		Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171552)))
 		Support.ContextMenu.Invoke(settings, Support.ResourceReader.ReadInt32(171556))
-		' Only paper-size indexes 0 and 1 call Holder1142. Any other value skips it, so that
+		' Only PaperType results 0 and 1 call Holder1142. Any other value skips it, so that
 		' setting keeps whatever it held when the report started.
-		Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.QuotationDetail.cmbPaperSize)
+		Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Options.PaperType)
 			Case 0
 				Support.Holder1142.Invoke(settings, Support.ResourceReader.ReadInt32(171560))
 			Case 1
