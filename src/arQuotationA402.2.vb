@@ -50,15 +50,15 @@ Partial Public Class arQuotationA402
 #Region "Events"
     ''' <summary>
     ''' Runs once per data row. It advances the row counter and decides the row's visibility from
-    ''' the quotation grid's row count.
+    ''' the configured line limit.
     ''' </summary>
     Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' Nothing in this handler resets the counter, so it keeps rising with every fetched row.
         _quotationNo += ConstantTable.GetValue(174812)
         ' The comparison is strict. The row that brings the counter exactly to the limit still
         ' takes the Else branch, and only the rows after it take the first branch. The limit is
-        ' read from the quotation grid on every fetch, so it is not cached.
-        If _quotationNo > KestrelHolder.GetLimit(ReportContext.ActiveDocument.QuotationDetail.dgvData) Then
+        ' read from the active document's parameters on every fetch, so it is not cached.
+        If _quotationNo > KestrelHolder.GetLimit(ReportContext.ActiveDocument.Params.intPrintingA4_32LinesVersion) Then
             ' The table value becomes a Boolean by comparison with zero, so any nonzero entry
             ' counts as True.
             FetchHelper.SetVisible(e, ConstantTable.GetValue(174816) <> 0)
@@ -81,8 +81,8 @@ Partial Public Class arQuotationA402
         ProtectedSelfHolder019.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174836)))
         Support.ContextMenu.Invoke(c, CType(ConstantTable.GetValue(174840), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only results 0 and 1 set a paper kind. Any other value leaves the paper size as it was
-        ' before this handler ran, so a new paper size needs its own Case here.
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.QuotationDetail.cmbPaperSize)
+        ' before this handler ran, so a new tax mode needs its own Case here.
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.Params.CodeTypeTaxSQL)
             Case 0
                 Holder1142.Invoke(c, CType(ConstantTable.GetValue(174844), System.Drawing.Printing.PaperKind))
             Case 1

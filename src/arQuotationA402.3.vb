@@ -6,24 +6,24 @@ Partial Public Class arQuotationA402
 
     Private Sub PrintDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         txtItem.Text = CStr(_quotationNo) & ""
-        Dim frm As frmQuotationDetail = Support.ReportContext.ActiveDocument.QuotationDetail
-        txtDescription.Text = Trim(CStr(frm.dgvData.Rows(_currentRow).Cells("sDes").Value))
+        Dim frm As frmQuotationDetail = frmQuotationDetail
+        txtDescription.Text = Trim(CStr(frm.dgvDetails.Rows(_currentRow).Cells("sDes").Value))
         Dim isChecked As Boolean
-        If Trim(CStr(frm.dgvData.Rows(_currentRow).Cells("dWrantyExp").Value)) <> "" Then
-            isChecked = CBool(frm.chkShowWarranty.Checked)
-            If isChecked Then txtDescription.Text = txtDescription.Text & "Warranty : " & Trim(CStr(frm.dgvData.Rows(_currentRow).Cells("dWrantyExp").Value))
+        If Trim(CStr(frm.dgvDetails.Rows(_currentRow).Cells("dWrantyExp").Value)) <> "" Then
+            isChecked = CBool(frm.ShowWarranty)
+            If isChecked Then txtDescription.Text = txtDescription.Text & "Warranty : " & Trim(CStr(frm.dgvDetails.Rows(_currentRow).Cells("dWrantyExp").Value))
         End If
-        txtQty.Text = Format(CDbl(frm.dgvData.Rows(_currentRow).Cells("iQty").Value), "#,##0.00")
-        txtUnit.Text = Trim(CStr(frm.dgvData.Rows(_currentRow).Cells("sUnit").Value))
-        txtPrice.Text = Format(CDbl(frm.dgvData.Rows(_currentRow).Cells("curPrice").Value), "#,##0.00")
-        isChecked = Support.ReportContext.ActiveDocument.QuotationDetail.chkShowVat.Checked
+        txtQty.Text = Format(CDbl(frm.dgvDetails.Rows(_currentRow).Cells("iQty").Value), "#,##0.00")
+        txtUnit.Text = Trim(CStr(frm.dgvDetails.Rows(_currentRow).Cells("sUnit").Value))
+        txtPrice.Text = Format(CDbl(frm.dgvDetails.Rows(_currentRow).Cells("curPrice").Value), "#,##0.00")
+        isChecked = frmQuotationDetail.chkVat.Checked
         If isChecked Then
-            txtCashPrice.Text = Format(CDbl(frm.dgvData.Rows(_currentRow).Cells("curCashPrice").Value), "#,##0.00")
+            txtCashPrice.Text = Format(CDbl(frm.dgvDetails.Rows(_currentRow).Cells("curCashPrice").Value), "#,##0.00")
         Else
             ' Without the rate option the cash price prints as stored, unformatted.
-            txtCashPrice.Text = CStr(frm.dgvData.Rows(_currentRow).Cells("curCashPrice").Value) & ""
+            txtCashPrice.Text = CStr(frm.dgvDetails.Rows(_currentRow).Cells("curCashPrice").Value) & ""
         End If
-        txtTotal.Text = Format(CDbl(frm.dgvData.Rows(_currentRow).Cells("curTotal").Value), "#,##0.00")
+        txtTotal.Text = Format(CDbl(frm.dgvDetails.Rows(_currentRow).Cells("curTotal").Value), "#,##0.00")
         frm = Nothing
         ' Adds the printed total, already rounded to two decimals by the format, so the running
         ' total matches the printed lines.

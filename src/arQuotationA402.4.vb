@@ -9,29 +9,29 @@ Partial Public Class arQuotationA402
     ''' an empty or non-numeric field on the form throws and the report is left unfilled.
     ''' </summary>
     Private Sub FillReportFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooterSection.Format
-        Dim fDoc As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
-        Me.txtTotHT.Text = Format(CDbl(fDoc.txtNetTotal.Text), StringTable2.GetString(9062))
-        Me.txtRemise.Text = Format(CDbl(fDoc.txtDiscount.Text), StringTable2.GetString(9062))
+        Dim fDoc As frmQuotationDetail = ReportContext.ActiveDocument.TheCurrentQuotation
+        Me.txtTotHT.Text = Format(CDbl(fDoc.txtTotHT.Text), StringTable2.GetString(9062))
+        Me.txtRemise.Text = Format(CDbl(fDoc.txtDiscountAmount.Text), StringTable2.GetString(9062))
         Me.txtHTNetAccount.Text = Format(CDbl(Me.txtTotHT.Text) - CDbl(Me.txtRemise.Text), StringTable2.GetString(9062))
-        Me.txtRemise.Text = Format(CDbl(fDoc.txtDiscount.Text), StringTable2.GetString(9062))
+        Me.txtRemise.Text = Format(CDbl(fDoc.txtDiscountAmount.Text), StringTable2.GetString(9062))
         Me.txtAccount.Text = Format(CDbl(fDoc.txtAccount.Text), StringTable2.GetString(9062))
         ' The net reads back the discount and deposit as already formatted, so any rounding from
         ' the format carries into it. Example: 1000 − 100 − 200 = 700.
-        Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtNetTotal.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text), StringTable2.GetString(9062))
+        Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text), StringTable2.GetString(9062))
         Me.txtAvoirpur.Text = Format(CDbl(fDoc.txtUsedValue.Text), StringTable2.GetString(9062))
         Dim docType As Integer
         ' For this one document type, the used value is also taken off. Example: 1000 − 100 − 200
         ' − 50 = 650.
-        If fDoc.cboDocumentType.SelectedIndex = ResourceReader.ReadInt32(174904) Then
-            Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtNetTotal.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text) - CDbl(Me.txtAvoirpur.Text), StringTable2.GetString(9062))
+        If fDoc.cboDocType.SelectedIndex = ResourceReader.ReadInt32(174904) Then
+            Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text) - CDbl(Me.txtAvoirpur.Text), StringTable2.GetString(9062))
         Else
-            Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtNetTotal.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text), StringTable2.GetString(9062))
+            Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text), StringTable2.GetString(9062))
         End If
-        Me.txtTotTTC.Text = Format(CDbl(fDoc.txtGrandTotal.Text), StringTable2.GetString(9062))
+        Me.txtTotTTC.Text = Format(CDbl(fDoc.txtTotTTC.Text), StringTable2.GetString(9062))
         ' Words are built from the formatted total, so they match the printed figure.
         Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(Me.txtTotTTC.Text)))
         If fDoc.chkShowClientMF.Checked Then
-            Me.txtClientMF.Text = "" & Trim(fDoc.txtCustomerTaxId.Text.Replace(StringTable2.GetString(232), ""))
+            Me.txtClientMF.Text = "" & Trim(fDoc.txtClientMF.Text.Replace(StringTable2.GetString(232), ""))
         Else
             Me.txtClientMF.Text = ""
         End If
@@ -54,7 +54,7 @@ Partial Public Class arQuotationA402
             End If
         End If
         If RecordStore.Product.ShowDate Then
-            Me.lblDate.Text = Format(fDoc.dtpDateQuotation.Value, StringTable2.GetString(22572))
+            Me.lblDate.Text = Format(fDoc.dtpDate.Value, StringTable2.GetString(22572))
             Me.lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(174936))
         End If
         ' Visibility changes only when the checkbox matches the stored value. Otherwise the
@@ -76,13 +76,13 @@ Partial Public Class arQuotationA402
             Me.lnAccount2.Visible = ResourceReader.ReadInt32(174992) <> 0
         End If
         fDoc = QuotationDetailFormHolder067.QuotationDetailForm
-        docType = ReportContext.ActiveDocument.QuotationDetail.cboDocumentType.SelectedIndex
+        docType = ReportContext.ActiveDocument.TheCurrentQuotation.cboDocType.SelectedIndex
         ' The title wraps the quotation number between a prefix that depends on the document type
         ' and a shared suffix.
         If docType = ResourceReader.ReadInt32(174996) Then
-            Me.lblDocTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationId.Text & StringTable2.GetString(10647)
+            Me.lblDocTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.TheCurrentQuotation.txtDocNumber.Text & StringTable2.GetString(10647)
         Else
-            Me.lblDocTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationId.Text & StringTable2.GetString(10647)
+            Me.lblDocTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.TheCurrentQuotation.txtDocNumber.Text & StringTable2.GetString(10647)
         End If
     End Sub
 

@@ -11,27 +11,27 @@ Partial Public Class arQuotationA402
         Dim sNotification2 As String
         Dim cQuation As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
 
-        ' When ShowTaxId is set, the raw value is shown. Otherwise the resource caption and a space
-        ' come first. A gcsNOTARA subject shows the registration number in place of the tax number.
-        If RecordStore.Product.ShowTaxId = True Then
-            If cQuation.txtSubject.Text <> gcsNOTARA Then
-                txtENTFISCID.Text = RecordStore.Product.TaxNumber
+        ' When bShowVATNumber is set, the raw value is shown. Otherwise the resource caption and
+        ' cVar.sSp come first. A gcsNOTARA subject shows the RA in place of the VAT number.
+        If cEnt.bShowVATNumber = True Then
+            If cQuation.sSubject <> gcsNOTARA Then
+                txtENTFISCID.Text = cEnt.sVATNumber
             Else
-                ' If ShowRegNo is false here, txtENTFISCID keeps whatever text it already had.
-                If RecordStore.Product.ShowRegNo = True Then
-                    txtENTFISCID.Text = RecordStore.Product.RegistrationNo
+                ' If bShowRA is false here, txtENTFISCID keeps whatever text it already had.
+                If cEnt.bShowRA = True Then
+                    txtENTFISCID.Text = cEnt.sRA
                 End If
-                txtVATAdd.Text = RecordStore.Product.TaxDetails
+                txtVATAdd.Text = cEnt.LoadEnterprise().bankInfo.sVAT
             End If
         Else
-            If cQuation.txtSubject.Text = gcsNOTARA Then
-                If RecordStore.Product.ShowRegNo = True Then
-                    txtENTFISCID.Text = My.Resources.Proposal_ENFISCID & " " & RecordStore.Product.RegistrationNo
+            If cQuation.sSubject = gcsNOTARA Then
+                If cEnt.bShowRA = True Then
+                    txtENTFISCID.Text = My.Resources.Proposal_ENFISCID & cVar.sSp & cEnt.sRA
                 Else
-                    txtENTFISCID.Text = My.Resources.Proposal_ENFISCID & " " & My.Resources.Proposal_prs_41
+                    txtENTFISCID.Text = My.Resources.Proposal_ENFISCID & cVar.sSp & My.Resources.Proposal_prs_41
                 End If
             Else
-                txtENTFISCID.Text = My.Resources.Proposal_ENFISCID & " " & RecordStore.Product.TaxNumber
+                txtENTFISCID.Text = My.Resources.Proposal_ENFISCID & cVar.sSp & cEnt.sVATNumber
             End If
         End If
 
@@ -40,63 +40,63 @@ Partial Public Class arQuotationA402
         ' phone number ends the address text.
         Select Case cQuation.iLanguage
             Case 0
-                txtEntTel.Text = String.Format("{0} {1}", RecordStore.Product.PhonePrefix, RecordStore.Product.Phone)
-                txtEntFax.Text = String.Format("{0} {1}", RecordStore.Product.PhonePrefix, RecordStore.Product.Fax)
-                txtAddress.Text = String.Format("{0} {1}{2}{3}{4}{5}{6}", RecordStore.Product.Address, RecordStore.Product.City, RecordStore.Product.PostalCode, RecordStore.Product.CityPreposition, RecordStore.Product.Country, RecordStore.Product.PhonePrefix, RecordStore.Product.Phone)
+                txtEntTel.Text = String.Format("{0} {1}", cEnt.GetPhoneFaxNo, cEnt.sPhone)
+                txtEntFax.Text = String.Format("{0} {1}", cEnt.GetPhoneFaxNo, cEnt.sFax)
+                txtAddress.Text = String.Format("{0} {1}{2}{3}{4}{5}{6}", cEnt.sAddress, cEnt.sCity, cEnt.sZip, cEnt.sCityPreposition, cEnt.GetCountry.sDescr, cEnt.GetPhoneFaxNo, cEnt.sPhone)
             Case 1
-                txtEntTel.Text = String.Format("{0} {1}", RecordStore.Product.PhonePrefix, RecordStore.Product.PhoneEnglish)
-                txtEntFax.Text = String.Format("{0} {1}", RecordStore.Product.PhonePrefix, RecordStore.Product.FaxEnglish)
-                txtAddress.Text = String.Format("{0} {1}{2}{3}{4}{5}{6}", RecordStore.Product.AddressEnglish, RecordStore.Product.CityEnglish, RecordStore.Product.PostalCode, RecordStore.Product.CityPrepositionEnglish, RecordStore.Product.CountryEnglish, RecordStore.Product.PhonePrefix, RecordStore.Product.PhoneEnglish)
+                txtEntTel.Text = String.Format("{0} {1}", cEnt.GetPhoneFaxNo, cEnt.sPhoneEN)
+                txtEntFax.Text = String.Format("{0} {1}", cEnt.GetPhoneFaxNo, cEnt.sFaxEN)
+                txtAddress.Text = String.Format("{0} {1}{2}{3}{4}{5}{6}", cEnt.sAddressEN, cEnt.sCityEN, cEnt.sZip, cEnt.sCityPrepositionEN, cEnt.GetCountry.sDescrEN, cEnt.GetPhoneFaxNo, cEnt.sPhoneEN)
         End Select
-        txtEntEMail.Text = RecordStore.Product.Email & RecordStore.Product.CertifiedEmail
-        txtEntWebSite.Text = RecordStore.Product.Website
+        txtEntEMail.Text = cEnt.sEMail & cEnt.sEmailPEC
+        txtEntWebSite.Text = cEnt.sWeb
 
         sNotification2 = String.Empty
-        If (RecordStore.Defaults.PrintNotification = True) Then
-            ' When both notes are present they are joined through SharedHolder138 with gcsSpace2 and gcsDash.
+        If (cVar.cParam.bPrintNotification = True) Then
+            ' When both notes are present they are joined through cUti with gcsSpace2 and gcsDash.
             ' Otherwise whichever one is non-empty is used, and the result stays empty when
             ' printing is switched off.
-            If (Not String.IsNullOrEmpty(RecordStore.Product.Notes)) And (Not String.IsNullOrEmpty(RecordStore.Product.Notes2)) Then
-                sNotification2 = SharedHolder138.Invoke(gcsSpace2, RecordStore.Product.Notes, gcsDash, RecordStore.Product.Notes2)
-            ElseIf (Not String.IsNullOrEmpty(RecordStore.Product.Notes)) Then
-                sNotification2 = RecordStore.Product.Notes
-            ElseIf (Not String.IsNullOrEmpty(RecordStore.Product.Notes2)) Then
-                sNotification2 = RecordStore.Product.Notes2
+            If (Not String.IsNullOrEmpty(cEnt.sNotes)) And (Not String.IsNullOrEmpty(cEnt.sNotes2)) Then
+                sNotification2 = cUti.sConcatWithDelimitierAndLimit(gcsSpace2, cEnt.sNotes, gcsDash, cEnt.sNotes2)
+            ElseIf (Not String.IsNullOrEmpty(cEnt.sNotes)) Then
+                sNotification2 = cEnt.sNotes
+            ElseIf (Not String.IsNullOrEmpty(cEnt.sNotes2)) Then
+                sNotification2 = cEnt.sNotes2
             End If
         End If
 
         sNotification = String.Empty
-        If (RecordStore.Defaults.PrintAdditionalNotification = True) Then
-            If (Not String.IsNullOrEmpty(RecordStore.Product.NotificationLine1)) And (Not String.IsNullOrEmpty(RecordStore.Product.NotificationLine2)) Then
-                sNotification = SharedHolder138.Invoke(gcsSpace2, RecordStore.Product.NotificationLine1, gcsDash, RecordStore.Product.NotificationLine2)
-            ElseIf (Not String.IsNullOrEmpty(RecordStore.Product.NotificationLine1)) Then
-                sNotification = RecordStore.Product.NotificationLine1
-            ElseIf (Not String.IsNullOrEmpty(RecordStore.Product.NotificationLine2)) Then
-                sNotification = RecordStore.Product.NotificationLine2
+        If (cVar.cParam.bPrintAdditionalNotification = True) Then
+            If (Not String.IsNullOrEmpty(cEnt.sNotificationFirstLine)) And (Not String.IsNullOrEmpty(cEnt.sNotificationSecndLine)) Then
+                sNotification = cUti.sConcatWithDelimitierAndLimit(gcsSpace2, cEnt.sNotificationFirstLine, gcsDash, cEnt.sNotificationSecndLine)
+            ElseIf (Not String.IsNullOrEmpty(cEnt.sNotificationFirstLine)) Then
+                sNotification = cEnt.sNotificationFirstLine
+            ElseIf (Not String.IsNullOrEmpty(cEnt.sNotificationSecndLine)) Then
+                sNotification = cEnt.sNotificationSecndLine
             End If
         End If
 
-        ' The additional notification follows the company's Notes after two line breaks. When there is
-        ' none, the field shows Notes alone.
+        ' The additional notification follows cEnt.sNotes after two line breaks. When there is
+        ' none, the field shows sNotes alone.
         If (sNotification <> String.Empty) Then
-            sNotification = vbCrLf & vbCrLf & sNotification
-            txtEntNoteFirstLine.Text = String.Format("{0}{1}", RecordStore.Product.Notes, sNotification)
+            sNotification = cVar.sCRLF & cVar.sCRLF & sNotification
+            txtEntNoteFirstLine.Text = String.Format("{0}{1}", cEnt.sNotes, sNotification)
         Else
-            txtEntNoteFirstLine.Text = String.Format("{0}", RecordStore.Product.Notes)
+            txtEntNoteFirstLine.Text = String.Format("{0}", cEnt.sNotes)
         End If
 
         ' The logo is hidden by default and appears only on familiar documents that have a logo
         ' path. The image itself comes from LogoImageHolder, not from that path.
         txtLogo.Visible = False
         If cQuation.bFamiliar Then
-            If (Not String.IsNullOrEmpty(RecordStore.Product.LogoFile)) Then
+            If (Not String.IsNullOrEmpty(cEnt.sPathLogoReports)) Then
                 txtLogo.Visible = True
                 txtLogo.Image = LogoImageHolder.LogoImage
             End If
         End If
 
-        ' The quotation print defaults, read by the estimate-note and default-note checks below.
-        Dim frmDocDetail = RecordStore.Defaults
+        ' This is fetched once and read by the estimate-note and default-note checks below.
+        Dim frmDocDetail = cVar.cParam.GetFormDocumentDetail(cQuation.iIDFormDetl)
 
         If cQuation.bFamiliar = True Then
             lblCustomerCode.Visible = False
@@ -108,7 +108,7 @@ Partial Public Class arQuotationA402
             lblCustomerAddress.Visible = False
             ' This text is set even though the field is hidden, and it is set again
             ' unconditionally at the end.
-            txtCustomerAddress.Text = cQuation.txtAddress.Text & " " & cQuation.txtCity.Text & " " & cQuation.txtPostal.Text
+            txtCustomerAddress.Text = cQuation.sCustomerAddress & cVar.sSp & cQuation.sCustomerCity & cVar.sSp & cQuation.sCustomerZip
             txtCustomerAddress.Visible = False
             lblCustomerCity.Visible = False
         Else
@@ -132,7 +132,7 @@ Partial Public Class arQuotationA402
             lblNoteTextNote.Visible = False
         ElseIf (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERESTIMATEFAMILY) OrElse (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERESTIMATECLIENT) Then
             lblNote.Visible = False
-            If frmDocDetail.PrintEstimationNote Then
+            If frmDocDetail.bPrintEstimationNote Then
                 lblNoteTitle.Visible = True
             Else
                 lblNoteTitle.Visible = False
@@ -141,7 +141,7 @@ Partial Public Class arQuotationA402
             lblNoteTextNote.Visible = True
         ElseIf (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERESTIMATECLIENTCOMMESSA) OrElse (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERESTIMATEFAMILYCOMMESSA) Then
             lblNote.Visible = False
-            If frmDocDetail.PrintEstimationNote Then
+            If frmDocDetail.bPrintEstimationNote Then
                 lblNoteTitle.Visible = True
             Else
                 lblNoteTitle.Visible = False
@@ -192,91 +192,91 @@ Partial Public Class arQuotationA402
 
         ' Later blocks overwrite lblNote.Text for proforma and corrective-invoice forms, so this
         ' default must stay before them.
-        If (cQuation.txtSubject.Text <> gcsNOTAACCR) AndAlso (cQuation.txtSubject.Text <> gcsNOTADEBT) Then
+        If (cQuation.sSubject <> gcsNOTAACCR) AndAlso (cQuation.sSubject <> gcsNOTADEBT) Then
             ' The form's default note applies only when automatic printing is on and the default
             ' is not gcsNULL.
-            If (frmDocDetail.PrintNoteAuto = True) AndAlso (frmDocDetail.NotePrintDefault <> gcsNULL) Then
-                lblNote.Text = frmDocDetail.NotePrintDefault
+            If (frmDocDetail.bPrintNoteAuto = True) AndAlso (frmDocDetail.sNotePrintDefault <> gcsNULL) Then
+                lblNote.Text = frmDocDetail.sNotePrintDefault
             Else
-                lblNote.Text = cQuation.txtRemark.Text
+                lblNote.Text = cQuation.sNote
             End If
         End If
 
         If (cQuation.iIDFormDetl = myDocEnum.cFormDetailPUSELLERPROFORMACLIENT) OrElse (cQuation.iIDFormDetl = myDocEnum.cFormDetailPUSELLERPROFORMAFAMILY) Then
             ' When an order number exists, sNote1 is appended after two line breaks.
-            If cQuation.cmbOrderNo.Text <> gcsNULL Then
-                lblNote.Text = cQuation.txtRemark.Text & vbCrLf & vbCrLf & cQuation.sNote1
+            If cQuation.sOrderNr <> gcsNULL Then
+                lblNote.Text = cQuation.sNote & cVar.sCRLF & cVar.sCRLF & cQuation.sNote1
             Else
-                lblNote.Text = cQuation.txtRemark.Text
+                lblNote.Text = cQuation.sNote
             End If
         End If
         If (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERCORRECTIVEINVOICECLIENT) OrElse (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERCORRECTIVEINVOICEFAMILY) Then
-            lblNote.Text = cQuation.txtRemark.Text
+            lblNote.Text = cQuation.sNote
         End If
 
         ' For forms other than the estimate ones sNoteEst stays empty, so this label then shows
         ' only sNote1.
         lblNoteTextNote.Text = cQuation.sNote1 & sNoteEst
 
-        txtAutoCheck.Text = cQuation.cboDocumentType.Text
+        txtAutoCheck.Text = cQuation.sTitleTypeQuotation
 
         ' The title is read again after incrementTypeTitleParameters so that the refreshed value
         ' is printed. Commessa estimates keep the title read just above and are not incremented.
         If (cQuation.iIDFormDetl <> myDocEnum.cFormDetailSELLERESTIMATECLIENTCOMMESSA) AndAlso (cQuation.iIDFormDetl <> myDocEnum.cFormDetailSELLERESTIMATEFAMILYCOMMESSA) Then
             incrementTypeTitleParameters()
-            txtAutoCheck.Text = cQuation.cboDocumentType.Text
+            txtAutoCheck.Text = cQuation.sTitleTypeQuotation
         End If
 
         ' Familiar documents clear the auto-check text, and both branches use the same main title.
         If cQuation.bFamiliar = True Then
             txtAutoCheck.Text = ""
-            txtMainTItle.Text = cQuation.cboDocumentType.Text
+            txtMainTItle.Text = cQuation.sTitleTypeQuotation
         Else
-            txtMainTItle.Text = cQuation.cboDocumentType.Text
+            txtMainTItle.Text = cQuation.sTitleTypeQuotation
         End If
 
-        txtCustomerName.Text = cQuation.txtCustomerName.Text
-        txtCustomerVatNum.Text = cQuation.txtCustomerTaxId.Text
-        txtCustomerCode.Text = cQuation.txtCustomerId.Text
-        ' For familiar documents the number is filled only when the order number is not Nothing. Only the
+        txtCustomerName.Text = cQuation.sCustomer
+        txtCustomerVatNum.Text = cQuation.sCustomerVATNr
+        txtCustomerCode.Text = cQuation.iIDCustomer
+        ' For familiar documents the number is filled only when sOrderNr is not Nothing. Only the
         ' client estimate gets values, and every other form clears txtNr.
         If cQuation.bFamiliar = True Then
-            If cQuation.cmbOrderNo.Text IsNot Nothing Then
+            If cQuation.sOrderNr IsNot Nothing Then
                 Select Case cQuation.iIDFormDetl
                     Case myDocEnum.cFormDetailSELLERESTIMATECLIENT
-                        txtNr.Text = cQuation.cmbOrderNo.Text
-                        txtNrA.Text = cQuation.txtQuotationId.Text
+                        txtNr.Text = cQuation.sOrderNr
+                        txtNrA.Text = cQuation.iAutoIncrement.ToString
                     Case Else
                         txtNr.Text = ""
                 End Select
             End If
         Else
             If (cQuation.iIDFormDetl = myDocEnum.cFormDetailPUSELLERPROFORMACLIENT) OrElse (cQuation.iIDFormDetl = myDocEnum.cFormDetailPUSELLERPROFORMAFAMILY) Then
-                txtNr.Text = cQuation.txtQuotationId.Text
-                txtNrA.Text = cQuation.txtQuotationId.Text
+                txtNr.Text = cQuation.sAutoNum.ToString
+                txtNrA.Text = cQuation.sAutoIncrement.ToString
             ElseIf (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERESTIMATECLIENT) OrElse (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERESTIMATEFAMILY) Then
-                txtNrA.Text = cQuation.txtQuotationId.Text
-                txtNrB.Text = cQuation.cmbOrderNo.Text
+                txtNrA.Text = cQuation.sAutoNumQuot.ToString
+                txtNrB.Text = cQuation.sOrderNr
             ElseIf (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERESTIMATECLIENTCOMMESSA) OrElse (cQuation.iIDFormDetl = myDocEnum.cFormDetailSELLERESTIMATEFAMILYCOMMESSA) Then
-                txtNrA.Text = cQuation.cmbOrderNo.Text
+                txtNrA.Text = cQuation.sOrderNr
             Else
-                txtNrA.Text = cQuation.txtQuotationId.Text
+                txtNrA.Text = cQuation.iAutoIncrement.ToString
             End If
         End If
 
         ' All three date fields show the same print date.
-        txtPrntDt.Text = CStr(Today)
-        txtMthDt.Text = CStr(Today)
-        txtMth.Text = CStr(Today)
+        txtPrntDt.Text = cQuation.PrintDate
+        txtMthDt.Text = cQuation.PrintDate
+        txtMth.Text = cQuation.PrintDate
         ' Familiar documents print no document date and hide its label.
         If cQuation.bFamiliar = True Then
             txtDt.Text = ""
             lblDate.Visible = False
         Else
-            txtDt.Text = cQuation.dtpDateQuotation.Text
+            txtDt.Text = cQuation.DocDate
         End If
         txtQuot.Visible = False
-        txtCustomerAddress.Text = cQuation.txtAddress.Text & " " & cQuation.txtCity.Text & " " & cQuation.txtPostal.Text
+        txtCustomerAddress.Text = cQuation.sCustomerAddress & cVar.sSp & cQuation.sCustomerCity & cVar.sSp & cQuation.sCustomerZip
 
     End Sub
 
