@@ -14,39 +14,39 @@ Partial Public Class arQuotationA403
     ''' </summary>
     Private Sub FillQuotationTotals(sender As Object, e As EventArgs) Handles PageFooterSection.Format
         Dim objParent As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
-        txtTotalPrice.Text = Format(CDbl(objParent.txtNetTotal.Text), StringTable2.GetString(9062))
+        txtTotalPrice.Text = Format(CDbl(objParent.txtTotalPrice.Text), StringTable2.GetString(9062))
         txtDiscountAmount.Text = Format(CDbl(objParent.txtDiscount.Text), StringTable2.GetString(9062))
         txtNetAmount.Text = Format(CDbl(txtTotalPrice.Text) - CDbl(txtDiscountAmount.Text), StringTable2.GetString(9062))
         txtDiscountAmount.Text = Format(CDbl(objParent.txtDiscount.Text), StringTable2.GetString(9062))
         txtSocialContribution.Text = Format(CDbl(objParent.txtSocialContribution.Text), StringTable2.GetString(9062))
         ' The discount and contribution are read back from the report fields, so net uses the
         ' values already rounded by the display format.
-        txtNetAmount.Text = Format(CDbl(objParent.txtNetTotal.Text) - CDbl(txtDiscountAmount.Text) - CDbl(txtSocialContribution.Text), StringTable2.GetString(9062))
+        txtNetAmount.Text = Format(CDbl(objParent.txtTotalPrice.Text) - CDbl(txtDiscountAmount.Text) - CDbl(txtSocialContribution.Text), StringTable2.GetString(9062))
         txtVatAmount.Text = Format(CDbl(objParent.txtVat.Text), StringTable2.GetString(9062))
         'VAT
         If objParent.cboDocumentType.SelectedIndex = ResourceReader.ReadInt32(178204) Then
             ' VAT is subtracted from net only for this document type. For example, total 1000,
             ' discount 100, contribution 50 and VAT 150 give 700 here, or 850 otherwise.
-            txtNetAmount.Text = Format(CDbl(objParent.txtNetTotal.Text) - CDbl(txtDiscountAmount.Text) - CDbl(txtSocialContribution.Text) - CDbl(txtVatAmount.Text), StringTable2.GetString(9062))
+            txtNetAmount.Text = Format(CDbl(objParent.txtTotalPrice.Text) - CDbl(txtDiscountAmount.Text) - CDbl(txtSocialContribution.Text) - CDbl(txtVatAmount.Text), StringTable2.GetString(9062))
         Else
-            txtNetAmount.Text = Format(CDbl(objParent.txtNetTotal.Text) - CDbl(txtDiscountAmount.Text) - CDbl(txtSocialContribution.Text), StringTable2.GetString(9062))
+            txtNetAmount.Text = Format(CDbl(objParent.txtTotalPrice.Text) - CDbl(txtDiscountAmount.Text) - CDbl(txtSocialContribution.Text), StringTable2.GetString(9062))
         End If
 
-        txtTotalToPay.Text = Format(CDbl(objParent.txtGrandTotal.Text), StringTable2.GetString(9062))
+        txtTotalToPay.Text = Format(CDbl(objParent.txtTotalToPay.Text), StringTable2.GetString(9062))
         ' The words come from the formatted total, so they match the printed figure.
         txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(txtTotalToPay.Text)))
 
-        If objParent.chkPrintRemark.Checked Then
+        If objParent.chkShowNote.Checked Then
             ' When the box is unchecked the note is always blank.
-            txtNote.Text = "" & Replace(Trim(objParent.txtRemark.Text), StringTable2.GetString(232), "")
+            txtNote.Text = "" & Replace(Trim(objParent.txtNote.Text), StringTable2.GetString(232), "")
         Else
             txtNote.Text = ""
         End If
 
-        If RecordStore.Product.ShowLogo Then
-            If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
+        If RecordStore.Defaults.ShowLogo Then
+            If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName) Then
                 ' Image.FromFile keeps the logo file locked until the image is disposed.
-                picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName)
                 picLogo.Visible = ResourceReader.ReadInt32(178208) <> 0
             Else
                 picLogo.Visible = ResourceReader.ReadInt32(178212) <> 0
@@ -55,25 +55,25 @@ Partial Public Class arQuotationA403
             picLogo.Visible = ResourceReader.ReadInt32(178216) <> 0
         End If
 
-        If RecordStore.Product.PrintHeaderText Then
-            If If(String.Compare(Trim(RecordStore.Product.HeaderText1), "", ResourceReader.ReadInt32(178220) <> 0) = ResourceReader.ReadInt32(178224), 1, 0) = ResourceReader.ReadInt32(178228) Then
-                lblHeaderText.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText1 & StringTable2.GetString(24774)
+        If RecordStore.Defaults.ShowHeaderText Then
+            If If(String.Compare(Trim(RecordStore.Defaults.HeaderText), "", ResourceReader.ReadInt32(178220) <> 0) = ResourceReader.ReadInt32(178224), 1, 0) = ResourceReader.ReadInt32(178228) Then
+                lblHeaderText.Text = StringTable2.GetString(303845) & RecordStore.Defaults.HeaderText & StringTable2.GetString(24774)
                 lblHeaderText.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(178232))
             End If
         End If
 
         If RecordStore.Product.ShowDate Then
             ' The date comes from the form's picker, not today's date.
-            lblDate.Text = Format(objParent.dtpDateQuotation.Value, StringTable2.GetString(22572))
+            lblDate.Text = Format(objParent.dtpDate.Value, StringTable2.GetString(22572))
             lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(178236))
         End If
 
         objParent = QuotationDetailFormHolder067.QuotationDetailForm
         Select Case ReportContext.ActiveDocument.QuotationDetail.cboDocumentType.SelectedIndex
             Case ResourceReader.ReadInt32(178240)
-                lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationId.Text & StringTable2.GetString(10647)
+                lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationNumber.Text & StringTable2.GetString(10647)
             Case Else
-                lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationId.Text & StringTable2.GetString(10647)
+                lblTitle.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationNumber.Text & StringTable2.GetString(10647)
         End Select
 
     End Sub

@@ -63,9 +63,9 @@ Partial Public Class arQuotationA403
         ' previous one.
         _quotationId = _quotationId + Add_Five
 
-        ' The test is strictly greater than. A counter equal to the quotation grid's row count still
+        ' The test is strictly greater than. A counter equal to v_iDefRowsFooterInvoice still
         ' produces a row, and only the first value above it ends the data.
-        If _quotationId > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData) Then
+        If _quotationId > v_iDefRowsFooterInvoice Then
 
             eArgs.EOF = True
 
@@ -85,15 +85,15 @@ Partial Public Class arQuotationA403
 
         With Me.PageSettings
 
-            ' All four margins come from the print margins in AppFlags and pass through Twips_To_MM before
+            ' All four margins come from tPlSeting_Landscape and pass through Twips_To_MM before
             ' they reach PageSettings.
-            .Margins.Left = Twips_To_MM(Support.AppFlags.PrintMarginLeft)
-            .Margins.Right = Twips_To_MM(Support.AppFlags.PrintMarginRight)
-            .Margins.Top = Twips_To_MM(Support.AppFlags.PrintMarginTop)
-            .Margins.Bottom = Twips_To_MM(Support.AppFlags.PrintMarginBottom)
+            .Margins.Left = Twips_To_MM(tPlSeting_Landscape.Hleft)
+            .Margins.Right = Twips_To_MM(tPlSeting_Landscape.Hright)
+            .Margins.Top = Twips_To_MM(tPlSeting_Landscape.Vtop)
+            .Margins.Bottom = Twips_To_MM(tPlSeting_Landscape.Vbottom)
 
-            ' Portrait is applied on every call, whatever the landscape settings hold.
-            .Orientation = DataDynamics.ActiveReports.Document.PageOrientation.Portrait
+            ' Portrate is applied on every call, whatever the landscape settings hold.
+            .Orientation = Portrate
             ' Only 0 and 1 are handled. Any other value leaves PaperKind as it already was.
             Select Case My.Settings.dPlTyp_Landscape
 
