@@ -62,7 +62,7 @@ Partial Public Class arQuotationA403
             End If
         End If
 
-        If RecordStore.Product.ShowDate Then
+        If RecordStore.Defaults.ShowDate Then
             ' The date comes from the form's picker, not today's date.
             lblDate.Text = Format(objParent.dtpDate.Value, StringTable2.GetString(22572))
             lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(178236))
