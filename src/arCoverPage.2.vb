@@ -473,7 +473,6 @@ Partial Public Class arCoverPage
         Me.TextBox9.Height = ResourceReader.ReadSingle(158668)
         Me.TextBox9.Left = ResourceReader.ReadSingle(158672)
         Me.TextBox9.Name = StringTable2.GetString(13098)
-        Me.TextBox9.OutputFormat = resources.GetString(StringTable2.GetString(292557))
         Me.TextBox9.Style = StringTable2.GetString(308093)
         Me.TextBox9.Text = StringTable2.GetString(13098)
         Me.TextBox9.Top = ResourceReader.ReadSingle(158676)

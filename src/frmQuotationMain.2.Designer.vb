@@ -111,7 +111,6 @@ Partial Class frmQuotationMain
         'ButtonItem1
         '
         Me.ButtonItem1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem1.Image = CType(resources.GetObject("ButtonItem1.Image"), System.Drawing.Image)
         Me.ButtonItem1.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem1.Name = "ButtonItem1"
         Me.ButtonItem1.Text = "New"
@@ -120,7 +119,6 @@ Partial Class frmQuotationMain
         'ButtonItem2
         '
         Me.ButtonItem2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem2.Image = CType(resources.GetObject("ButtonItem2.Image"), System.Drawing.Image)
         Me.ButtonItem2.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem2.Name = "ButtonItem2"
         Me.ButtonItem2.Text = "Duplicate"
@@ -130,7 +128,6 @@ Partial Class frmQuotationMain
         '
         Me.ButtonItem3.BeginGroup = True
         Me.ButtonItem3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem3.Image = CType(resources.GetObject("ButtonItem3.Image"), System.Drawing.Image)
         Me.ButtonItem3.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem3.Name = "ButtonItem3"
         Me.ButtonItem3.Text = "Edit"
@@ -138,7 +135,6 @@ Partial Class frmQuotationMain
         'ButtonItem4
         '
         Me.ButtonItem4.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem4.Image = CType(resources.GetObject("ButtonItem4.Image"), System.Drawing.Image)
         Me.ButtonItem4.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem4.Name = "ButtonItem4"
         Me.ButtonItem4.Text = "Active"
@@ -146,7 +142,6 @@ Partial Class frmQuotationMain
         'ButtonItem5
         '
         Me.ButtonItem5.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem5.Image = CType(resources.GetObject("ButtonItem5.Image"), System.Drawing.Image)
         Me.ButtonItem5.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem5.Name = "ButtonItem5"
         Me.ButtonItem5.Text = "Inactive"
@@ -155,7 +150,6 @@ Partial Class frmQuotationMain
         '
         Me.ButtonItem6.BeginGroup = True
         Me.ButtonItem6.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem6.Image = CType(resources.GetObject("ButtonItem6.Image"), System.Drawing.Image)
         Me.ButtonItem6.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem6.Name = "ButtonItem6"
         Me.ButtonItem6.Text = "Delete"
@@ -164,7 +158,6 @@ Partial Class frmQuotationMain
         '
         Me.ButtonItem11.BeginGroup = True
         Me.ButtonItem11.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem11.Image = CType(resources.GetObject("ButtonItem11.Image"), System.Drawing.Image)
         Me.ButtonItem11.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem11.Name = "ButtonItem11"
         Me.ButtonItem11.SubItemsExpandWidth = 14
@@ -174,7 +167,6 @@ Partial Class frmQuotationMain
         '
         Me.ButtonItem16.BeginGroup = True
         Me.ButtonItem16.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem16.Image = CType(resources.GetObject("ButtonItem16.Image"), System.Drawing.Image)
         Me.ButtonItem16.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem16.Name = "ButtonItem16"
         Me.ButtonItem16.Text = "Save"
@@ -185,7 +177,6 @@ Partial Class frmQuotationMain
         Me.ButtonItem23.BeginGroup = True
         Me.ButtonItem23.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.ButtonItem23.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem23.Image = CType(resources.GetObject("ButtonItem23.Image"), System.Drawing.Image)
         Me.ButtonItem23.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem23.Name = "ButtonItem23"
         Me.ButtonItem23.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem24, Me.ButtonItem28})
@@ -194,13 +185,11 @@ Partial Class frmQuotationMain
         '
         'ButtonItem24
         '
-        Me.ButtonItem24.Image = CType(resources.GetObject("ButtonItem24.Image"), System.Drawing.Image)
         Me.ButtonItem24.Name = "ButtonItem24"
         Me.ButtonItem24.Text = "Lock"
         '
         'ButtonItem28
         '
-        Me.ButtonItem28.Image = CType(resources.GetObject("ButtonItem28.Image"), System.Drawing.Image)
         Me.ButtonItem28.Name = "ButtonItem28"
         Me.ButtonItem28.Text = "Approve"
         '
@@ -208,7 +197,6 @@ Partial Class frmQuotationMain
         '
         Me.ButtonItem29.BeginGroup = True
         Me.ButtonItem29.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem29.Image = CType(resources.GetObject("ButtonItem29.Image"), System.Drawing.Image)
         Me.ButtonItem29.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem29.Name = "ButtonItem29"
         Me.ButtonItem29.SubItemsExpandWidth = 14
@@ -219,7 +207,6 @@ Partial Class frmQuotationMain
         '
         Me.ButtonItem33.BeginGroup = True
         Me.ButtonItem33.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem33.Image = CType(resources.GetObject("ButtonItem33.Image"), System.Drawing.Image)
         Me.ButtonItem33.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem33.Name = "ButtonItem33"
         Me.ButtonItem33.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.Both
@@ -230,7 +217,6 @@ Partial Class frmQuotationMain
         'ButtonItem34
         '
         Me.ButtonItem34.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem34.Image = CType(resources.GetObject("ButtonItem34.Image"), System.Drawing.Image)
         Me.ButtonItem34.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem34.Name = "ButtonItem34"
         Me.ButtonItem34.Text = "Clone Data"
@@ -238,7 +224,6 @@ Partial Class frmQuotationMain
         'ButtonItem36
         '
         Me.ButtonItem36.Checked = True
-        Me.ButtonItem36.Image = CType(resources.GetObject("ButtonItem36.Image"), System.Drawing.Image)
         Me.ButtonItem36.Name = "ButtonItem36"
         Me.ButtonItem36.Text = "Send SMS"
         '
@@ -246,7 +231,6 @@ Partial Class frmQuotationMain
         '
         Me.ButtonItem37.BeginGroup = True
         Me.ButtonItem37.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem37.Image = CType(resources.GetObject("ButtonItem37.Image"), System.Drawing.Image)
         Me.ButtonItem37.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem37.Name = "ButtonItem37"
         Me.ButtonItem37.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem38, Me.ButtonItem39})
@@ -257,14 +241,12 @@ Partial Class frmQuotationMain
         'ButtonItem38
         '
         Me.ButtonItem38.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem38.Image = CType(resources.GetObject("ButtonItem38.Image"), System.Drawing.Image)
         Me.ButtonItem38.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem38.Name = "ButtonItem38"
         Me.ButtonItem38.Text = "Print Preview"
         '
         'ButtonItem39
         '
-        Me.ButtonItem39.Image = CType(resources.GetObject("ButtonItem39.Image"), System.Drawing.Image)
         Me.ButtonItem39.Name = "ButtonItem39"
         Me.ButtonItem39.Text = "Print Quotation"
         '
@@ -272,7 +254,6 @@ Partial Class frmQuotationMain
         '
         Me.ButtonItem35.BeginGroup = True
         Me.ButtonItem35.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonItem35.Image = CType(resources.GetObject("ButtonItem35.Image"), System.Drawing.Image)
         Me.ButtonItem35.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ButtonItem35.Name = "ButtonItem35"
         Me.ButtonItem35.Text = "Exit"
@@ -321,7 +302,6 @@ Partial Class frmQuotationMain
         Me.btnQAddCust.FlatAppearance.BorderColor = System.Drawing.Color.LightGray
         Me.btnQAddCust.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.btnQAddCust.Font = New System.Drawing.Font("Segoe UI", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnQAddCust.Image = CType(resources.GetObject("btnQAddCust.Image"), System.Drawing.Image)
         Me.btnQAddCust.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnQAddCust.Location = New System.Drawing.Point(1470, 35)
         Me.btnQAddCust.Name = "btnQAddCust"
@@ -427,7 +407,6 @@ Partial Class frmQuotationMain
         'btnQuery
         '
         Me.btnQuery.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnQuery.Image = CType(resources.GetObject("btnQuery.Image"), System.Drawing.Image)
         Me.btnQuery.Location = New System.Drawing.Point(1420, 103)
         Me.btnQuery.Name = "btnQuery"
         Me.btnQuery.Size = New System.Drawing.Size(70, 60)
@@ -540,7 +519,6 @@ Partial Class frmQuotationMain
         Me.Controls.Add(Me.grpFilter)
         Me.Controls.Add(Me.MetroToolbar1)
         Me.Font = New System.Drawing.Font("Segoe UI", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "frmQuotationMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -120,7 +120,6 @@ Partial Class frmSetMargin
         Me.CloseButton.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.CloseButton.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(186, Byte))
-        Me.CloseButton.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CloseButton.Location = New System.Drawing.Point(182, 371)
         Me.CloseButton.Name = "btnClose"
@@ -210,7 +209,6 @@ Partial Class frmSetMargin
         Me.Controls.Add(Me.GroupBox1)
         Me.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(186, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
