@@ -75,7 +75,7 @@ Partial Public Class frmInvBillDetail
 
     End Sub
 
-    Private Sub HandleButtonClick(sender As Object, e As EventArgs)
+    Private Sub HandleButtonClick(sender As Object, e As EventArgs) Handles CancelButton.Click
         StringDateHelpers.ClearInputLanguages()
     End Sub
 

@@ -47,7 +47,7 @@ Partial Public Class frmInvBillMain
 
     End Sub
 
-    Private Sub OnPlaceholderClick(sender As Object, e As EventArgs)
+    Private Sub OnPlaceholderClick(sender As Object, e As EventArgs) Handles btnHelp.Click
     End Sub
 
     Private Sub ProcessRowIndexes(sender As Object, e As EventArgs) Handles btnPrintBill.Click
