@@ -6,7 +6,7 @@ Imports Support
 Partial Public Class arCoverPage
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub PopulateCoverPage(sender As Object, e As EventArgs)
+    Private Sub PopulateCoverPage(sender As Object, e As EventArgs) Handles Me.ReportStart
         Dim clientAddress, clientCity, clientCountry, clientPostalCode, clientProvince, phoneText, contactText As String
 
         ' The stored sizes are in centimetres and are converted because ActiveReports page
@@ -92,7 +92,7 @@ Partial Public Class arCoverPage
 
         txtClientName.Text = frmDetail.txtClientName.Text
         clientAddress = Trim(frmDetail.txtAddress.Text)
-        clientCity = Trim(frmDetail.txtCity.Text)
+        clientCity = Trim(frmDetail._customerAmphurTextBox.Text)
         clientProvince = Trim(frmDetail.txtProvince.Text)
         clientPostalCode = Trim(frmDetail.txtPostalCode.Text)
         clientCountry = Trim(frmDetail.txtCountry.Text)
@@ -147,7 +147,7 @@ Partial Public Class arCoverPage
         End If
         ' CDbl throws if the amount box is empty or not numeric, so the amount must parse before
         ' the report runs.
-        txtAmount.Text = Format(CDbl(frmDetail.txtAmount.Text), StringTable2.GetString(9062))
+        txtAmount.Text = Format(CDbl(frmDetail._netTotalTextBox.Text), StringTable2.GetString(9062))
         txtDescription.Text = frmDetail.txtDescription.Text
     End Sub
 

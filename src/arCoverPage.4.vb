@@ -3,11 +3,15 @@ Option Compare Text
 Partial Public Class arCoverPage
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    Private Const PIPE_SYMBOL As String = "|"
+    Private Const BLANK_SPACE As String = " "
+    Private Const BLANK_STRING As String = ""
+
     ''' <summary>
     ''' Reads the default frmInvoiceDetail instance, so that form must hold the invoice being
     ''' printed.
     ''' </summary>
-    Private Sub FillInvoiceFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillInvoiceFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         Dim sMemo, sBuyer, sDueDate, sNet As String
         With My.Forms.frmInvoiceDetail
             lblCustomerName.Text = .cboCustomer.Text
@@ -84,7 +88,7 @@ Partial Public Class arCoverPage
         txtInvoiceTotal.Text = My.Forms.frmInvoiceDetail.lblInvoiceTotal.Text
     End Sub
 
-    Private Sub OnDetailNoOp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDetailNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.BeforePrint
 
     End Sub
 End Class

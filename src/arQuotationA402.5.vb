@@ -6,9 +6,10 @@ Imports Support
 Partial Public Class arQuotationA402
     Inherits ActiveReport
 
-    Private Sub PopulateQuotationFields(sender As Object, e As EventArgs)
+    Private Sub PopulateQuotationFields(sender As Object, e As EventArgs) Handles PageHeaderSection.Format
         Dim sNotification As String
         Dim sNotification2 As String
+        Dim cQuation As frmQuotationDetail = ReportContext.ActiveDocument.QuotationDetail
 
         ' When bShowVATNumber is set, the raw value is shown. Otherwise the resource caption and
         ' cVar.sSp come first. A gcsNOTARA subject shows the RA in place of the VAT number.

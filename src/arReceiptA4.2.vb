@@ -65,7 +65,7 @@ Partial Public Class arReceiptA4
     ''' Runs once per fetched record. _intState is never reset here, so the count carries over
     ''' across records for the life of this report instance.
     ''' </summary>
-    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' The step is added before the test, so the record that reaches the limit counts toward
         ' it.
         _intState += ResourceReader.ReadInt32(181676)
@@ -84,7 +84,7 @@ Partial Public Class arReceiptA4
     ''' <summary>
     ''' Either resets _resourceKey to a read value or adds a read step to it.
     ''' </summary>
-    Private Sub AdvancePageCounter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AdvancePageCounter(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PageStart
         ' The inner If gives 1 when _resourceKey is below the read bound and 0 otherwise. That 1
         ' or 0 is compared with a second read value, so the branch depends on both values and not
         ' on the comparison alone.

@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptA4
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub ConfigurePage(sender As Object, e As EventArgs)
+    Private Sub ConfigurePage(sender As Object, e As EventArgs) Handles Me.ReportStart
         With PageSettings
             .Margins.Left = CmToInch(ResourceReader.ReadSingle(181704))
             .Margins.Right = ResourceReader.ReadSingle(181708)
@@ -61,9 +61,9 @@ Partial Public Class arReceiptA4
         lblReceiptTitle.Text = UCase(CStr(My.Forms.frmInvoiceDetail.ReceiptTitle))
     End Sub
 
-    Private Sub FormatDetail(sender As Object, e As EventArgs)
+    Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
         txtRowNumber.Text = _intState & StringTable2.GetString(3425)
-        With My.Forms.frmInvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceDetail
             If CBool(.ShowProductCode) Then
                 txtDescription.Text = Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181744)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181748)).Value))
             Else
@@ -79,7 +79,7 @@ Partial Public Class arReceiptA4
             txtUnit.Text = Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181780)).Value))
         End With
         If CBool(My.Forms.frmInvoiceDetail.ShowPrice) Then
-            With My.Forms.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtUnitPrice.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181784)).Value), StringTable2.GetString(9062))
                 If CBool(My.Forms.frmInvoiceDetail.IsNumericTax) Then
                     txtTaxRate.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181788)).Value), StringTable2.GetString(9062))
@@ -94,7 +94,7 @@ Partial Public Class arReceiptA4
             ' format string. Lines printed without prices are never added.
             _doubleState += CDbl(txtAmount.Text)
         Else
-            With My.Forms.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtUnitPrice.Text = CStr(.BlankText)
                 txtTaxRate.Text = CStr(.BlankText)
                 txtAmount.Text = CStr(.BlankText)

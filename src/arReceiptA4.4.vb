@@ -10,12 +10,12 @@ Partial Public Class arReceiptA4
     ''' Fills the receipt detail from the open invoice screen, formatting every amount with one
     ''' shared number format from the string table.
     ''' </summary>
-    Private Sub FormatDetailSection(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatDetailSection(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
         ' An empty receipt id means no receipt is loaded. Only the amount, words, footer and
         ' narration fields are blanked. Check boxes, cheque details, logo and print dates keep
         ' their earlier values.
         If Me.txtReceiptId.Text = "" Then
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 Me.txtTotalAmount.Text = ""
                 Me.txtVatAmount.Text = ""
                 Me.txtBalance.Text = ""
@@ -30,8 +30,8 @@ Partial Public Class arReceiptA4
                 Me.txtNarration.Text = ""
             End With
         Else
-            With frmInvoiceDetail
-                If .chkShowAmounts.Checked Then
+            With ReportContext.ActiveDocument.InvoiceDetail
+                If ._chkPrintMoney.Checked Then
                     Select Case .cmbVatType.SelectedIndex
                         Case 0
                             Me.txtTotalAmount.Text = Format(CDbl(.txtTotalAmount.Text), StringTable2.GetString(9062))
@@ -55,14 +55,14 @@ Partial Public Class arReceiptA4
                             Me.txtNetAmount.Text = Format(CDbl(.txtNetAmount.Text), StringTable2.GetString(9062))
                             Me.txtTotalAmount.Text = Format(CDbl(.txtNetAmount.Text), StringTable2.GetString(9062))
                         Case 2, 3, 4
-                            Me.txtTotalAmount.Text = Format(CDbl(.txtTotalAmount.Text), StringTable2.GetString(9062))
+                            Me.txtTotalAmount.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
                             Me.txtVatAmount.Text = Format(CDbl(.txtVatAmount.Text), StringTable2.GetString(9062))
                             Me.txtBalance.Text = Format(CDbl(Me.txtTotalAmount.Text) - CDbl(Me.txtVatAmount.Text), StringTable2.GetString(9062))
                             Me.lblVatPercent.Text = StringTable2.GetString(295484) & .txtVatPercent.Text & StringTable2.GetString(10647)
                             Me.txtVatAmount.Text = Format(CDbl(.txtVatAmount.Text), StringTable2.GetString(9062))
                             Me.txtDiscount.Text = Format(CDbl(.txtDiscount.Text), StringTable2.GetString(9062))
                             Me.txtBalance.Text = Format(CDbl(.txtTotalAmount.Text) - CDbl(Me.txtVatAmount.Text) - CDbl(Me.txtDiscount.Text), StringTable2.GetString(9062))
-                            Me.txtAdvance.Text = Format(CDbl(.txtAdvance.Text), StringTable2.GetString(9062))
+                            Me.txtAdvance.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
                             If .cmbReceiptType.SelectedIndex = ResourceReader.ReadInt32(181816) Then
                                 Me.txtBalance.Text = Format(CDbl(.txtTotalAmount.Text) - CDbl(Me.txtVatAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
                             Else
@@ -113,7 +113,7 @@ Partial Public Class arReceiptA4
                         Me.chkCredit.Checked = ResourceReader.ReadInt32(181856) <> 0
                         Me.chkCheque.Checked = ResourceReader.ReadInt32(181860) <> 0
                         Me.chkBank.Checked = ResourceReader.ReadInt32(181864) <> 0
-                        Me.txtChequeDate.Text = .dtpChequeDate.Text
+                        Me.txtChequeDate.Text = ._datePaidPicker.Text
                         Me.txtChequeNo.Text = .txtChequeNo.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(181868) <> 0
                         Me.lblChequeNo.Visible = ResourceReader.ReadInt32(181872) <> 0
@@ -122,7 +122,7 @@ Partial Public Class arReceiptA4
                         Me.chkCredit.Checked = ResourceReader.ReadInt32(181880) <> 0
                         Me.chkCheque.Checked = ResourceReader.ReadInt32(181884) <> 0
                         Me.chkBank.Checked = ResourceReader.ReadInt32(181888) <> 0
-                        Me.txtChequeDate.Text = .dtpChequeDate.Text
+                        Me.txtChequeDate.Text = ._datePaidPicker.Text
                         Me.txtChequeNo.Text = .txtChequeNo.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(181892) <> 0
                         Me.lblChequeNo.Visible = ResourceReader.ReadInt32(181896) <> 0
@@ -131,18 +131,18 @@ Partial Public Class arReceiptA4
                         Me.chkCredit.Checked = ResourceReader.ReadInt32(181904) <> 0
                         Me.chkCheque.Checked = ResourceReader.ReadInt32(181908) <> 0
                         Me.chkBank.Checked = ResourceReader.ReadInt32(181912) <> 0
-                        Me.txtChequeDate.Text = .dtpChequeDate.Text
+                        Me.txtChequeDate.Text = ._datePaidPicker.Text
                         Me.txtChequeNo.Text = .txtChequeNo.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(181916) <> 0
                         Me.lblChequeNo.Visible = ResourceReader.ReadInt32(181920) <> 0
                 End Select
                 Me.txtPayableAccount.Text = .txtPayableAccount.Text
-                If RecordStore.Defaults.ShowLogo Then
-                    If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName) Then
+                If RecordStore.Product.ShowLogo Then
+                    If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                         ' Loads only when the logo option is on and the file exists under the
                         ' folder prefix. Image.FromFile keeps the file open while the image is in
                         ' use.
-                        Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName)
+                        Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                         Me.picLogo.Visible = ResourceReader.ReadInt32(181924) <> 0
                     Else
                         Me.picLogo.Visible = ResourceReader.ReadInt32(181928) <> 0
@@ -153,12 +153,12 @@ Partial Public Class arReceiptA4
                 ' The first print date needs both the company setting and the screen check box.
                 ' The second label below needs only the check box.
                 If RecordStore.Defaults.ShowPrintDate Then
-                    If frmInvoiceDetail.chkPrintDate.Checked Then
+                    If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
                         Me.lblPrintDate.Text = Format(frmInvoiceDetail.dtpPrintDate.Value, StringTable2.GetString(22572))
                         Me.lblPrintDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(181936))
                     End If
                 End If
-                If frmInvoiceDetail.chkPrintDate.Checked Then
+                If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
                     Me.lblPrintDate2.Text = Format(frmInvoiceDetail.dtpPrintDate.Value, StringTable2.GetString(22572))
                     Me.lblPrintDate2.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(181940))
                 End If

@@ -13,7 +13,7 @@ Partial Public Class arReceiptA4
     ''' invoice must be open before the report runs. Fields a branch skips keep whatever text or
     ''' visibility they already had.
     ''' </summary>
-    Private Sub FillDetailFields(sender As Object, e As EventArgs)
+    Private Sub FillDetailFields(sender As Object, e As EventArgs) Handles HeaderSection.Format
         Dim phoneLine, faxLine As String
         Dim parts As String()
         Dim invoice As frmInvoiceDetail
@@ -200,10 +200,10 @@ Partial Public Class arReceiptA4
         ' invoice holds the same object as ReportContext.ActiveDocument.Invoice, so the fields
         ' below read from that one instance.
         invoice = ReportContext.ActiveDocument.Invoice
-        ProtectedSelfHolder040.Invoke(Me.txtDescription, SelfHolder042.Apply(Holder045.Invoke(invoice.txtDescription)))
+        ProtectedSelfHolder040.Invoke(Me.txtDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ' The description goes to both txtDescription and rtbDescription. Only rtbDescription's
         ' visibility is tied to chkShowDescription below.
-        ClosingHolder.Invoke(Me.rtbDescription, SelfHolder042.Apply(Holder045.Invoke(invoice.txtDescription)))
+        ClosingHolder.Invoke(Me.rtbDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ProtectedSelfHolder040.Invoke(Me.txtCheckNumber, SelfHolder042.Apply(Holder045.Invoke(invoice.txtTypeNumber)))
         ' txtAmount is blanked explicitly when this check fails, so a value left from an earlier
         ' run is never printed.
@@ -221,7 +221,7 @@ Partial Public Class arReceiptA4
             ProtectedSelfHolder040.Invoke(Me.txtAddressValue, Holder045.Invoke(invoice.txtAddress))
         End If
         ProtectedSelfHolder040.Invoke(Me.txtAccountNumber, DayHolder.Apply("", Holder045.Invoke(invoice.txtAccountNo)))
-        ProtectedSelfHolder040.Invoke(Me.txtBankName, DayHolder.Apply("", Holder045.Invoke(invoice.txtBank)))
+        ProtectedSelfHolder040.Invoke(Me.txtBankName, DayHolder.Apply("", Holder045.Invoke(invoice._bankComboBox)))
         ' The due date passes through more conversions than the invoice date on the next line
         ' before formatting. Each date uses its own configured DateFormat entry.
         ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoice.dtpDueDate)))), CType(ResourceReader.ReadInt32(182520), DateFormat))))

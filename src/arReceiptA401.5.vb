@@ -10,7 +10,7 @@ Partial Public Class arReceiptA401
     ''' order-dependent: poText and commentText feed into txtDetails, and txtDetails is read back
     ''' before the comments are appended.
     ''' </summary>
-    Private Sub BindInvoiceDetail(sender As Object, e As EventArgs)
+    Private Sub BindInvoiceDetail(sender As Object, e As EventArgs) Handles PageHeader1.Format
         Dim poText As String
         Dim commentText As String
         Dim parts As String()
@@ -18,7 +18,7 @@ Partial Public Class arReceiptA401
 
         ' This tests the standard-title checkbox. One branch always uses the fixed titles from
         ' StringTable2. In the other branch, cases 3, 4, 6, 7 and 8 take the user's text from
-        ' txtCustomTitle instead. In both branches lblCopy gets one of two strings, depending only
+        ' _headerBillOneTextBox instead. In both branches lblCopy gets one of two strings, depending only
         ' on the case.
         Dim flag As Boolean = If(BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkStandardTitle), 1, 0) = ResourceReader.ReadInt32(185816)
         If flag Then
@@ -66,22 +66,22 @@ Partial Public Class arReceiptA401
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325644))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 3
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(295313))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtCustomTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     TextSetter.Invoke(lblCopy, StringTable2.GetString(303761))
             End Select
         End If
@@ -111,7 +111,7 @@ Partial Public Class arReceiptA401
         If flag Then
             check = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo)
             If check Then
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(185876) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -226,7 +226,7 @@ Partial Public Class arReceiptA401
             If flag Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(186172))
                 parts(ResourceReader.ReadInt32(186176)) = ""
-                parts(ResourceReader.ReadInt32(186180)) = RecordStore.Product.AddressLine1
+                parts(ResourceReader.ReadInt32(186180)) = RecordStore.Product.Street
                 parts(ResourceReader.ReadInt32(186184)) = StringTable2.GetString(69591)
                 parts(ResourceReader.ReadInt32(186188)) = SelfHolder042.Apply(RecordStore.Product.AddressLine2)
                 parts(ResourceReader.ReadInt32(186192)) = StringTable2.GetString(69588)
@@ -239,7 +239,7 @@ Partial Public Class arReceiptA401
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(186216))
                 parts(ResourceReader.ReadInt32(186220)) = ""
-                parts(ResourceReader.ReadInt32(186224)) = SelfHolder042.Apply(RecordStore.Product.AddressLine1)
+                parts(ResourceReader.ReadInt32(186224)) = SelfHolder042.Apply(RecordStore.Product.Street)
                 parts(ResourceReader.ReadInt32(186228)) = StringTable2.GetString(69574)
                 parts(ResourceReader.ReadInt32(186232)) = SelfHolder042.Apply(RecordStore.Product.AddressLine2)
                 parts(ResourceReader.ReadInt32(186236)) = StringTable2.GetString(69581)
@@ -253,7 +253,7 @@ Partial Public Class arReceiptA401
         Else
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(186260))
             parts(ResourceReader.ReadInt32(186264)) = ""
-            parts(ResourceReader.ReadInt32(186268)) = RecordStore.Product.AddressLine1
+            parts(ResourceReader.ReadInt32(186268)) = RecordStore.Product.Street
             parts(ResourceReader.ReadInt32(186272)) = StringTable2.GetString(69588)
             parts(ResourceReader.ReadInt32(186276)) = SelfHolder042.Apply(RecordStore.Product.AddressLine2)
             parts(ResourceReader.ReadInt32(186280)) = StringTable2.GetString(69588)
@@ -284,26 +284,26 @@ Partial Public Class arReceiptA401
         ProtectedSelfHolder040.Invoke(txtReference, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReference)))
         ' The amount from the form is printed only when this test passes. Otherwise txtAmount is
         ' cleared rather than left with its designed text.
-        check = SlotHolder078.Apply(PloverHolder.Invoke(detailForm.txtAmount), ResourceReader.ReadInt32(186328), ResourceReader.ReadInt32(186332) <> 0)
+        check = SlotHolder078.Apply(PloverHolder.Invoke(detailForm._grandTotalTextBox), ResourceReader.ReadInt32(186328), ResourceReader.ReadInt32(186332) <> 0)
         If check Then
-            ProtectedSelfHolder040.Invoke(txtAmount, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtAmount)))
+            ProtectedSelfHolder040.Invoke(txtAmount, SelfHolder042.Apply(Holder045.Invoke(detailForm._grandTotalTextBox)))
         Else
             ProtectedSelfHolder040.Invoke(txtAmount, "")
         End If
         ProtectedSelfHolder040.Invoke(txtPaymentMethod, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(detailForm.txtPaymentMethod))))
-        ProtectedSelfHolder040.Invoke(txtBank, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(detailForm.txtBank))))
+        ProtectedSelfHolder040.Invoke(txtBank, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(detailForm._bankComboBox))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Apply("", Holder045.Invoke(detailForm.txtAmountInWords)))
         ' txtPaymentDetails is filled only when the payment method passes this test. Otherwise it
         ' keeps whatever text it already holds.
         check = SlotHolder078.Apply(PloverHolder.Invoke(detailForm.txtPaymentMethod), ResourceReader.ReadInt32(186336), ResourceReader.ReadInt32(186340) <> 0)
-        If check Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(detailForm.txtDetails))
+        If check Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(detailForm._remarkTextBox))
         ProtectedSelfHolder040.Invoke(txtReceivedFrom, DayHolder.Apply("", Holder045.Invoke(detailForm.txtReceivedFrom)))
         ProtectedSelfHolder040.Invoke(txtTowards, DayHolder.Apply("", Holder045.Invoke(detailForm.txtTowards)))
         ' The receipt date goes through several conversions before formatting, while the cheque
         ' date is formatted straight from its picker. Each uses its own DateFormat read from
         ' resources.
         ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(detailForm.dtpReceiptDate)))), CType(ResourceReader.ReadInt32(186344), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(detailForm.dtpChequeDate), CType(ResourceReader.ReadInt32(186348), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(detailForm._datePaidPicker), CType(ResourceReader.ReadInt32(186348), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(detailForm.txtRemarks)))
 
         ' Each checkbox only chooses which resource flag is passed to Holder009. The values being

@@ -5,7 +5,7 @@ Partial Public Class arReceiptA402
     ''' Runs once when the report starts, before any section is laid out, so the page settings
     ''' changed here apply to the whole receipt.
     ''' </summary>
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim ps As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
 
         With ps

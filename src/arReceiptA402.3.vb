@@ -7,12 +7,12 @@ Partial Public Class arReceiptA402
     ''' Fills one printed detail line from the row at _lineNumber in the invoice item list. Every
     ''' read below uses the current _lineNumber, so it must only be advanced at the end.
     ''' </summary>
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.Format
 
         ' The item number comes from _pageNumber, not from the row index.
         ProtectedSelfHolder040.Invoke(fldItemNo, DayHolder.Invoke(SelfHolder007.Invoke(_pageNumber), StringTable2.GetString(3425)))
 
-        With frmInvoiceDetail
+        With ReportContext.ActiveDocument.InvoiceDetail
             If BoolConverter.Invoke(.ShowPartNumber) Then
                 ProtectedSelfHolder040.Invoke(fldItemDesc, InstanceHolder095.Invoke(SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189388))))), StringTable2.GetString(69588), SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189392)))))))
             Else
@@ -32,7 +32,7 @@ Partial Public Class arReceiptA402
         End With
 
         If BoolConverter.Invoke(frmInvoiceDetail.ShowPrices) Then
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ProtectedSelfHolder040.Invoke(fldPrice, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189428)))), StringTable2.GetString(9062)))
                 If BatchHolder2.Invoke(frmInvoiceDetail.TaxIncluded) Then
                     ProtectedSelfHolder040.Invoke(fldTax, SlotHolder026.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189432)))), StringTable2.GetString(9062)))
@@ -51,7 +51,7 @@ Partial Public Class arReceiptA402
         Else
             ' When prices are hidden, all three fields show BlankAmount and the running total is
             ' left unchanged.
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 ProtectedSelfHolder040.Invoke(fldPrice, Holder045.Invoke(.BlankAmount))
                 ProtectedSelfHolder040.Invoke(fldTax, Holder045.Invoke(.BlankAmount))
                 ProtectedSelfHolder040.Invoke(fldAmount, Holder045.Invoke(.BlankAmount))

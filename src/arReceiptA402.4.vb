@@ -9,7 +9,7 @@ Partial Public Class arReceiptA402
     ''' only the amount and note fields are blanked. Company name, receipt number and both
     ''' addresses are set after the branch, so they are filled either way.
     ''' </summary>
-    Private Sub LoadReceiptFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LoadReceiptFields(ByVal sender As Object, ByVal e As EventArgs) Handles PageFooter1.Format
 
         Dim oBlankForm As frmInvoiceDetail
         Dim oDetailForm As frmInvoiceDetail
@@ -63,7 +63,7 @@ Partial Public Class arReceiptA402
                 ' figure rather than the raw form value.
                 Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(Me.txtAmountReceived.Text)))
 
-                If oDetailForm.chkShowNotes.Checked Then
+                If oDetailForm._printRemarkCheckBox.Checked Then
                     Me.txtNotes.Text = "" & Trim(Replace(oDetailForm.txtNotes.Text, StringTable2.GetString(232), ""))
                 Else
                     Me.txtNotes.Text = ""
@@ -87,7 +87,7 @@ Partial Public Class arReceiptA402
                         Me.chkCheque.Checked = ResourceReader.ReadInt32(189512) <> 0
                         Me.chkCard.Checked = ResourceReader.ReadInt32(189516) <> 0
                         Me.chkTransfer.Checked = ResourceReader.ReadInt32(189520) <> 0
-                        Me.txtChequeDate.Text = oDetailForm.dtpChequeDate.Text
+                        Me.txtChequeDate.Text = oDetailForm._datePaidPicker.Text
                         Me.txtBankName.Text = oDetailForm.txtBankName.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(189524) <> 0
                         Me.lblBankName.Visible = ResourceReader.ReadInt32(189528) <> 0
@@ -96,7 +96,7 @@ Partial Public Class arReceiptA402
                         Me.chkCheque.Checked = ResourceReader.ReadInt32(189536) <> 0
                         Me.chkCard.Checked = ResourceReader.ReadInt32(189540) <> 0
                         Me.chkTransfer.Checked = ResourceReader.ReadInt32(189544) <> 0
-                        Me.txtChequeDate.Text = oDetailForm.dtpChequeDate.Text
+                        Me.txtChequeDate.Text = oDetailForm._datePaidPicker.Text
                         Me.txtBankName.Text = oDetailForm.txtBankName.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(189548) <> 0
                         Me.lblBankName.Visible = ResourceReader.ReadInt32(189552) <> 0
@@ -105,7 +105,7 @@ Partial Public Class arReceiptA402
                         Me.chkCheque.Checked = ResourceReader.ReadInt32(189560) <> 0
                         Me.chkCard.Checked = ResourceReader.ReadInt32(189564) <> 0
                         Me.chkTransfer.Checked = ResourceReader.ReadInt32(189568) <> 0
-                        Me.txtChequeDate.Text = oDetailForm.dtpChequeDate.Text
+                        Me.txtChequeDate.Text = oDetailForm._datePaidPicker.Text
                         Me.txtBankName.Text = oDetailForm.txtBankName.Text
                         Me.lblChequeDate.Visible = ResourceReader.ReadInt32(189572) <> 0
                         Me.lblBankName.Visible = ResourceReader.ReadInt32(189576) <> 0

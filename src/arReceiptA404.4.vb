@@ -9,10 +9,10 @@ Partial Public Class arReceiptA404
     ''' Fills one report line from the grid row at _pageIndex on the invoice detail form. It must
     ''' run once per line, in order, because it advances that row index itself.
     ''' </summary>
-    Private Sub FormatDetail(sender As Object, e As EventArgs)
+    Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
         txtLineNo.Text = _detailRowIndex & Support.StringTable2.GetString(3425)
 
-        With My.Forms.frmInvoiceDetail
+        With Support.ReportContext.ActiveDocument.InvoiceDetail
             txtItemCode.Text = Trim(CStr(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197860)).Value))
             txtItemDescription.Text = Trim(CStr(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197864)).Value))
             txtQuantity.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197868)).Value), Support.StringTable2.GetString(9062))
@@ -28,7 +28,7 @@ Partial Public Class arReceiptA404
         End With
 
         If My.Forms.frmInvoiceDetail.chkPrintAmounts.Checked Then
-            With My.Forms.frmInvoiceDetail
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 txtPrice.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197896)).Value), Support.StringTable2.GetString(9062))
                 If .chkUseTaxColumn.Checked Then
                     txtTax.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197900)).Value), Support.StringTable2.GetString(9062))
@@ -44,7 +44,7 @@ Partial Public Class arReceiptA404
             _runningTotal += CDbl(txtAmount.Text)
         Else
             ' When amounts are not printed, nothing is added to the running total.
-            With My.Forms.frmInvoiceDetail
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 txtPrice.Text = .lblHidden.Text
                 txtTax.Text = .lblHidden.Text
                 txtAmount.Text = .lblHidden.Text

@@ -10,7 +10,7 @@ Partial Public Class arReceiptA404
     ''' "received from" and footer lines at the end run in both branches, so they are filled even
     ''' when the invoice number is blank.
     ''' </summary>
-    Private Sub FillReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
         Dim FrmI As frmInvoiceDetail
         Dim FI As frmInvoiceDetail
         Dim i As Integer
@@ -120,7 +120,7 @@ Partial Public Class arReceiptA404
 
             Me.txtSVC_DETAIL_DESC_ARD.Text = FI.txtSVC_DETAIL_DESC_ARD.Text
 
-            If RecordStore.Defaults.ShowLogo Then
+            If RecordStore.Product.ShowLogo Then
                 ' The file path is MessageText followed by the configured file name. The
                 ' File.Exists check keeps Image.FromFile from throwing on a missing file. The
                 ' loaded file stays locked while the image is alive.
@@ -134,7 +134,7 @@ Partial Public Class arReceiptA404
                 Me.picLogo.Visible = ResourceReader.ReadInt32(198056) <> 0
             End If
 
-            If RecordStore.Defaults.ShowSignature Then
+            If RecordStore.Product.ShowSignature Then
                 If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile) Then
                     Me.picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile)
                     Me.picSignature.Visible = ResourceReader.ReadInt32(198060) <> 0

@@ -8,7 +8,7 @@ Partial Public Class arReceiptA404
     ''' set before this report formats. Order matters where a step reads a control written earlier,
     ''' as the web text append does with txtAddress.
     ''' </summary>
-    Private Sub FormatInvoiceDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatInvoiceDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Dim contactText As String
         Dim webText As String
         Dim parts As String()
@@ -123,7 +123,7 @@ Partial Public Class arReceiptA404
         If showBlock Then
             flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo)
             If flag Then
-                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
+                InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(198192) <> 0)
                 AssetHolder2.Invoke(picLogo)
             Else
@@ -318,7 +318,7 @@ Partial Public Class arReceiptA404
             ProtectedSelfHolder040.Invoke(txtCustomerCode, "")
         End If
         ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm.txtCustomerName))))
-        ProtectedSelfHolder040.Invoke(txtCustomerAddress, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm.txtCustomerAddress))))
+        ProtectedSelfHolder040.Invoke(txtCustomerAddress, DayHolder.Execute("", SelfHolder042.Execute(Holder045.Invoke(detailForm._customerAddressTextBox))))
         ProtectedSelfHolder040.Invoke(txtPhone, DayHolder.Execute("", Holder045.Invoke(detailForm.txtPhone)))
         ' This test reads txtCustomerName. When it fails, txtDeliveryAddress is not written at
         ' all.
@@ -326,7 +326,7 @@ Partial Public Class arReceiptA404
         If flag Then
             ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm.txtAddress))
         End If
-        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Execute("", Holder045.Invoke(detailForm.txtAmount)))
+        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Execute("", Holder045.Invoke(detailForm._grandTotalTextBox)))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Execute("", Holder045.Invoke(detailForm.txtAmountInWords)))
         ' The issue date passes through three conversions before formatting, while the due date is
         ' formatted straight from its picker. Each uses its own format code read at run time.

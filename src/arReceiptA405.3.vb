@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptA405
 	Inherits DataDynamics.ActiveReports.ActiveReport
 
-	Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeaderSection.Format
 		Dim blankForm, detailForm As frmInvoiceDetail
 		Dim paymentType As Integer
 		' When this test holds, the amount and text boxes are emptied, and no logo, header
@@ -29,7 +29,7 @@ Partial Public Class arReceiptA405
 			detailForm = ReportContext.ActiveDocument.CurrentForm
 			x = BoolConverter.Invoke(detailForm.chkShowAmounts)
 			If x Then
-				ProtectedSelfHolder040.Invoke(txtAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtAmount)), StringTable2.GetString(9062)))
+				ProtectedSelfHolder040.Invoke(txtAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._grandTotalTextBox)), StringTable2.GetString(9062)))
 				ProtectedSelfHolder040.Invoke(txtDiscount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtDiscountAmount)), StringTable2.GetString(9062)))
 				TextSetter.Invoke(lblVatRate, InstanceHolder095.Invoke(StringTable2.GetString(295484), Holder045.Invoke(detailForm.txtVatRate), StringTable2.GetString(10647)))
 				ProtectedSelfHolder040.Invoke(txtDeposit, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtDeposit)), StringTable2.GetString(9062)))
@@ -41,11 +41,11 @@ Partial Public Class arReceiptA405
 					' and shown, and the lines filling those boxes must stay above this one.
 					' For example, amount 100, discount 10, deposit 20 and withholding 5 give
 					' a net of 65 on this branch.
-					ProtectedSelfHolder040.Invoke(txtNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtAmount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDiscount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDeposit)) - DoubleConverter.Invoke(TextConverter.Invoke(txtWithholding)), StringTable2.GetString(9062)))
+					ProtectedSelfHolder040.Invoke(txtNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._grandTotalTextBox)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDiscount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDeposit)) - DoubleConverter.Invoke(TextConverter.Invoke(txtWithholding)), StringTable2.GetString(9062)))
 				Else
 					' On other payment types the withholding is still printed but is not
 					' subtracted, so the same figures give a net of 70.
-					ProtectedSelfHolder040.Invoke(txtNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtAmount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDiscount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDeposit)), StringTable2.GetString(9062)))
+					ProtectedSelfHolder040.Invoke(txtNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm._grandTotalTextBox)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDiscount)) - DoubleConverter.Invoke(TextConverter.Invoke(txtDeposit)), StringTable2.GetString(9062)))
 				End If
 				ProtectedSelfHolder040.Invoke(txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtTotal)), StringTable2.GetString(9062)))
 				' The words come from the text already placed in txtTotal, so this has to
@@ -53,7 +53,7 @@ Partial Public Class arReceiptA405
 				ProtectedSelfHolder040.Invoke(txtTotalInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Invoke(txtTotal)))))
 				x = BoolConverter.Invoke(detailForm.chkReference)
 				If x Then
-					ProtectedSelfHolder040.Invoke(txtReference, DayHolder.Invoke("", PolicyHolder.Invoke(SelfHolder042.Invoke(Holder045.Invoke(detailForm.txtReference), StringTable2.GetString(232), ""))))
+					ProtectedSelfHolder040.Invoke(txtReference, DayHolder.Invoke("", PolicyHolder.Invoke(SelfHolder042.Invoke(Holder045.Invoke(detailForm._referenceDocTextBox)), StringTable2.GetString(232), "")))
 				Else
 					ProtectedSelfHolder040.Invoke(txtReference, "")
 				End If

@@ -7,12 +7,12 @@ Partial Public Class arReceiptA406
     ''' Runs for each detail section and copies values from the open invoice entry form into the
     ''' receipt controls.
     ''' </summary>
-    Private Sub OnDetailFormat(sender As Object, e As System.EventArgs)
+    Private Sub OnDetailFormat(sender As Object, e As System.EventArgs) Handles PageFooter1.Format
         Dim receiptType As Integer
         ' With no bill number, every amount, the remarks and the footer are cleared. The title and
         ' receipt numbers are still set after this block.
         If Me.txtBillNo.Text = "" Then
-            With My.Forms.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 Me.txtBillAmount.Text = ""
                 Me.txtPaidBefore.Text = ""
                 Me.txtBalance.Text = ""
@@ -27,7 +27,7 @@ Partial Public Class arReceiptA406
                 Me.txtRemarks.Text = ""
             End With
         Else
-            With My.Forms.frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 If .chkBillDetails.Checked Then
                     ' CDbl throws on empty or non-numeric text, so the form's amount boxes must
                     ' hold numbers when bill details are ticked.
@@ -64,7 +64,7 @@ Partial Public Class arReceiptA406
                 End If
                 If .chkRemarks.Checked Then
                     ' Prefixing "" makes a Nothing remark come out as an empty string.
-                    Me.txtRemarks.Text = "" & Trim(Replace(.txtRemarks.Text, StringTable2.GetString(232), ""))
+                    Me.txtRemarks.Text = "" & Trim(Replace(._remarkTextBox.Text, StringTable2.GetString(232), ""))
                 Else
                     Me.txtRemarks.Text = ""
                 End If

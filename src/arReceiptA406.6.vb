@@ -8,7 +8,7 @@ Partial Public Class arReceiptA406
     ''' controls. Only the controls named below are set; any other control keeps its designed
     ''' value.
     ''' </summary>
-    Private Sub FillReceiptSections(sender As Object, e As EventArgs)
+    Private Sub FillReceiptSections(sender As Object, e As EventArgs) Handles ReportPageHeader.Format
         Dim strInvoiceNum1 As String
         Dim strDay1 As String
         Dim frm As frmInvoiceDetail

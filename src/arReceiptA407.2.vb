@@ -6,7 +6,7 @@ Partial Public Class arReceiptA407
     Inherits DataDynamics.ActiveReports.ActiveReport
 
 
-    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim c As PageSettings = Me.PageSettings
         c.Margins.Top = CmToInch(Global.Support.ResourceReader.ReadSingle(208064))
         c.Margins.Bottom = Global.Support.ResourceReader.ReadSingle(208068)

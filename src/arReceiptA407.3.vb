@@ -3,10 +3,10 @@ Imports Support
 Partial Public Class arReceiptA407
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         txtSerialNo.Text = CStr(_currentPage) & StringTable2.GetString(3425)
-        With frmInvoiceDetail
-            If .chkShowCode.Checked Then
+        With ReportContext.ActiveDocument.InvoiceDetail
+            If ._showIdCheckBox.Checked Then
                 txtDescription.Text = CStr(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208104)).Value) & StringTable2.GetString(69588) & CStr(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208108)).Value)
             Else
                 txtDescription.Text = CStr(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208112)).Value)
@@ -19,8 +19,8 @@ Partial Public Class arReceiptA407
             txtUnits.Text = Format(CDbl(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208136)).Value), StringTable2.GetString(9062))
             txtUOM.Text = CStr(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208140)).Value)
         End With
-        If frmInvoiceDetail.chkShowRates.Checked Then
-            With frmInvoiceDetail
+        If ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtRate.Text = Format(CDbl(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208144)).Value), StringTable2.GetString(9062))
                 If frmInvoiceDetail.optFixedTax.Checked Then
                     txtTax.Text = Format(CDbl(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208148)).Value), StringTable2.GetString(9062))
@@ -38,7 +38,7 @@ Partial Public Class arReceiptA407
             _totalAmount += CDbl(txtExt.Text)
         Else
             ' With rates hidden, the running total is not added to.
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtRate.Text = .txtBlank.Text
                 txtTax.Text = .txtBlank.Text
                 txtExt.Text = .txtBlank.Text

@@ -11,10 +11,10 @@ Partial Public Class arReceiptA407
     ''' form must be open and filled in first. The receipt shows whatever is on screen at that
     ''' moment.
     ''' </summary>
-    Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         If StrComp(txtNumeroRecibo.Text, "", If(ResourceReader.ReadInt32(208180) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(208184) Then
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 txtSubtotal.Text = ""
                 txtDescuento.Text = ""
                 txtNeto.Text = ""
@@ -29,7 +29,7 @@ Partial Public Class arReceiptA407
                 txtConcepto.Text = ""
             End With
         Else
-            With frmInvoiceDetail
+            With ReportContext.ActiveDocument.InvoiceDetail
                 If .chkMostrarValores.Checked Then
                     ' CDbl raises an error when a source field is empty or not a number, so every
                     ' amount field on the form must hold parseable text whenever values are shown.
@@ -45,7 +45,7 @@ Partial Public Class arReceiptA407
                         txtNeto.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text), StringTable2.GetString(9062))
                     End If
 
-                    txtTotal.Text = Format(CDbl(.txtTotal.Text), StringTable2.GetString(9062))
+                    txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
                     txtTotalLetras.Text = StringDateHelpers.ConvertCharacterSet(NumeroALetras(CDbl(txtTotal.Text)))
 
                     If .chkConcepto.Checked Then

@@ -42,7 +42,7 @@ Partial Public Class arReceiptA408
     Private WithEvents BottomRuleLine As DataDynamics.ActiveReports.Line
 
 #Region "Events"
-    Private Sub OnDetailFetch(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub OnDetailFetch(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         ' _pageIndex is never reset here, so a second run of the same instance starts from where
         ' the last one stopped.
         _pageIndex += Support.ResourceReader.ReadInt32(211284)
@@ -56,7 +56,7 @@ Partial Public Class arReceiptA408
         End If
     End Sub
 
-    Private Sub UpdatePageCounter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdatePageCounter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         ' When the comparison result matches the stored value, the counter is set back to a fixed
         ' start; otherwise it grows by a fixed step, so it cycles rather than growing without
         ' limit.
@@ -64,7 +64,7 @@ Partial Public Class arReceiptA408
         _lookupKey += Support.ResourceReader.ReadInt32(211308)
     End Sub
 
-    Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim pstSetting As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         ' These four calls set the page margins on the same margins object taken from pstSetting;
         ' three values pass through ConvertUnit first.

@@ -5,7 +5,7 @@ Partial Public Class arReceiptA408
     ''' Called once per detail row. Each call reads grid row _pageCount and advances it at the
     ''' end, so the grid rows and the report rows must stay in the same order.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.Format
         Support.ProtectedSelfHolder040.Invoke(txtLineNo, Support.DayHolder.Call(Support.SelfHolder007.Call(_pageIndex), Support.StringTable2.GetString(3425)))
         With Support.ReportContext.ActiveDocument.InvoiceDetail
             Dim condition As Boolean = Support.BoolConverter.Invoke(.chkShowItemCode)
@@ -19,7 +19,7 @@ Partial Public Class arReceiptA408
             condition = If(Support.SlotHolder106.Call(Support.SelfHolder042.Call(Support.SharedHolder062.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(.grdItems), _pageCount)), Support.ResourceReader.ReadInt32(211372))))), "", Support.ResourceReader.ReadInt32(211376) <> 0) = Support.ResourceReader.ReadInt32(211380), 1, 0) = Support.ResourceReader.ReadInt32(211384)
             Dim enabled As Boolean
             If condition Then
-                enabled = Support.BoolConverter.Invoke(.chkShowNotes)
+                enabled = Support.BoolConverter.Invoke(._printRemarkCheckBox)
                 If enabled Then
                     ' This appends to the text already in txtDescription, so it must run after
                     ' the description is set on either branch above.
@@ -27,7 +27,7 @@ Partial Public Class arReceiptA408
                 End If
             End If
         End With
-        Dim showPrices As Boolean = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkShowPrices)
+        Dim showPrices As Boolean = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney)
         If showPrices Then
             With Support.ReportContext.ActiveDocument.InvoiceDetail
                 Support.ProtectedSelfHolder040.Invoke(txtPrice, Support.SlotHolder026.Call(Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(.grdItems), _pageCount)), Support.ResourceReader.ReadInt32(211392)))), Support.StringTable2.GetString(9062)))

@@ -9,7 +9,7 @@ Partial Public Class arReceiptA408
     ''' note fields. The phone string must exist before the address is built, and the address
     ''' before the web text is added to it.
     ''' </summary>
-    Private Sub FormatReceiptDetail(sender As Object, e As EventArgs)
+    Private Sub FormatReceiptDetail(sender As Object, e As EventArgs) Handles PageHeader1.Format
         Dim phoneText As String
         Dim webText As String
         Dim parts As String()
@@ -279,12 +279,12 @@ Partial Public Class arReceiptA408
         Else
             ProtectedSelfHolder040.Invoke(txtPaymentMode, "")
         End If
-        ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientAddress))))
-        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientCity))))
+        ProtectedSelfHolder040.Invoke(txtClientAddress, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm._customerAddressTextBox))))
+        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Run("", SelfHolder042.Run(Holder045.Invoke(detailForm._customerAmphurTextBox))))
         ProtectedSelfHolder040.Invoke(txtClientPhone, DayHolder.Run("", Holder045.Invoke(detailForm.txtPhone)))
-        ' The test reads txtClientAddress but the value copied is txtAddress. With no else,
+        ' The test reads _customerAddressTextBox but the value copied is _addressTextBox. With no else,
         ' txtDeliveryAddress keeps its earlier text whenever the test fails.
-        condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm.txtClientAddress), ResourceReader.ReadInt32(212012), ResourceReader.ReadInt32(212016) <> 0)
+        condition2 = SlotHolder078.Run(PloverHolder.Invoke(detailForm._customerAddressTextBox), ResourceReader.ReadInt32(212012), ResourceReader.ReadInt32(212016) <> 0)
         If condition2 Then ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm.txtAddress))
         ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Run("", Holder045.Invoke(detailForm.txtTaxId)))
         ProtectedSelfHolder040.Invoke(txtClientRegistration, DayHolder.Run("", Holder045.Invoke(detailForm.txtRegistration)))

@@ -6,7 +6,7 @@ Partial Public Class arReceiptA409
     ''' Fills one detail line from grid row _lineIndex. Every cell read below uses that index, so it
     ''' must still point at this row until the last step.
     ''' </summary>
-    Private Sub PrintDetailLine(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PrintDetailLine(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         ' The serial text comes from _currentPage, not from _lineIndex.
         Support.ProtectedSelfHolder040.Apply(txtSerialNo, Support.DayHolder.Invoke(Support.SelfHolder007.Invoke(_currentPage), Support.StringTable2.GetString(3425)))
         Dim blnOption As Boolean

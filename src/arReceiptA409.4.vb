@@ -6,7 +6,7 @@ Partial Public Class arReceiptA409
     ''' layout or a filled one. The part from the balance onward runs in both cases, so a blank
     ''' receipt still gets the balance, company name, document label and footers.
     ''' </summary>
-    Private Sub PopulateInvoiceDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PopulateInvoiceDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
         Dim oEmptyForm, oForm As frmInvoiceDetail
         Dim nDocumentType As Integer
         ' The blank layout is chosen by comparing the report's own invoice number text with an
@@ -53,7 +53,7 @@ Partial Public Class arReceiptA409
                     ' With the same numbers the net is 85 here, because the second tax is left in.
                     Support.ProtectedSelfHolder040.Invoke(txtNet, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtTotal)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtDiscount)) - Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtTax1)), Support.StringTable2.GetString(9062)))
                 End If
-                Support.ProtectedSelfHolder040.Invoke(txtAmount, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm.txtAmount)), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Invoke(txtAmount, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm._grandTotalTextBox)), Support.StringTable2.GetString(9062)))
                 ' The words are built from the formatted amount text just written above, so this
                 ' line must follow the amount line.
                 Support.ProtectedSelfHolder040.Invoke(txtAmountInWords, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Apply(Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtAmount)))))
@@ -61,7 +61,7 @@ Partial Public Class arReceiptA409
                 If bFlag Then
                     ' The remarks text is passed through a substitution on a table string before
                     ' it is printed.
-                    Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Apply("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Apply(Support.Holder045.Invoke(oForm.txtRemarks), Support.StringTable2.GetString(232), ""))))
+                    Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Apply("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Apply(Support.Holder045.Invoke(oForm._remarkTextBox)), Support.StringTable2.GetString(232), "")))
                 Else
                     Support.ProtectedSelfHolder040.Invoke(txtRemarks, "")
                 End If
@@ -109,7 +109,7 @@ Partial Public Class arReceiptA409
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215524) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215528) <> 0)
                 End Select
-                Support.ProtectedSelfHolder040.Invoke(txtDate, Support.Holder045.Invoke(oForm.txtDate))
+                Support.ProtectedSelfHolder040.Invoke(txtDate, Support.Holder045.Invoke(oForm._dateInvoicePicker))
             Else
                 ' Uses the form's blank text instead of empty strings, so the unissued layout
                 ' shows that placeholder in every amount box. The amount in words is still

@@ -5,12 +5,12 @@ Partial Public Class arReceiptA410
     ''' Runs once per detail section and reads the open frmInvoiceDetail, so that form must be
     ''' loaded with its item grid filled.
     ''' </summary>
-    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
 
         txtNo.Text = _currentRow & Global.Support.StringTable2.GetString(3425)
 
-        With My.Forms.frmInvoiceDetail
-            If .chkShowCode.Checked Then
+        With Support.ReportContext.ActiveDocument.InvoiceDetail
+            If ._showIdCheckBox.Checked Then
                 txtName.Text = Trim(CStr(.dgvItems.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219604)).Value)) & Global.Support.StringTable2.GetString(69588) & Trim(CStr(.dgvItems.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219608)).Value))
             Else
                 txtName.Text = Trim(CStr(.dgvItems.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219612)).Value))
@@ -18,7 +18,7 @@ Partial Public Class arReceiptA410
 
             ' The description is added only when this cell has text and the option is ticked.
             If Trim(CStr(.dgvItems.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219616)).Value)) <> "" Then
-                If .chkShowDescription.Checked Then
+                If ._chkPrintDescription.Checked Then
                     txtName.Text = txtName.Text & Global.Support.StringTable2.GetString(130359) & Trim(CStr(.dgvItems.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219632)).Value))
                 End If
             End If
@@ -27,8 +27,8 @@ Partial Public Class arReceiptA410
             txtUnit.Text = Trim(CStr(.dgvItems.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219640)).Value))
         End With
 
-        If My.Forms.frmInvoiceDetail.chkShowPrices.Checked Then
-            With My.Forms.frmInvoiceDetail
+        If Support.ReportContext.ActiveDocument.InvoiceDetail._chkPrintMoney.Checked Then
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 txtPrice.Text = Format(.dgvItems.Rows(_itemCount).Cells(Global.Support.ResourceReader.ReadInt32(219644)).Value, Global.Support.StringTable2.GetString(9062))
 
                 If My.Forms.frmInvoiceDetail.rbVatValue.Checked Then
@@ -43,7 +43,7 @@ Partial Public Class arReceiptA410
             ' the raw cell value, and only while prices are shown.
             _amountTotal += CDbl(txtAmount.Text)
         Else
-            With My.Forms.frmInvoiceDetail
+            With Support.ReportContext.ActiveDocument.InvoiceDetail
                 ' Controls are reused for every detail, so blanking them keeps an earlier row's
                 ' prices from showing.
                 txtPrice.Text = .txtBlank.Text

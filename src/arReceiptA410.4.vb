@@ -6,7 +6,7 @@ Partial Public Class arReceiptA410
     ''' Runs as an event handler. It either blanks the amount fields or copies them from the open
     ''' invoice's detail, then always fills the trailing terms, tariff and decimals fields.
     ''' </summary>
-    Private Sub PopulateInvoiceFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PopulateInvoiceFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
         ' The first branch only blanks fields and the second copies them from
         ' Support.ReportContext.ActiveDocument.InvoiceDetail. txtRate, the line-item fields and
         ' the service-code fields are not touched in the blanking branch.
@@ -76,7 +76,7 @@ Partial Public Class arReceiptA410
                             Support.SlotHolder053.Invoke(Me.txtLineAmountProductTax, (Support.ResourceReader.ReadInt32(219712) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountGSTax, (Support.ResourceReader.ReadInt32(219716) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountPSTax, (Support.ResourceReader.ReadInt32(219720) <> 0))
-                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtAccountNumber))
+                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtBankAccountNo))
                             Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmount, Support.Holder045.Invoke(.txtLineAmount))
                             Support.Holder009.Invoke(txtLineAmountLineAllowance, (Support.ResourceReader.ReadInt32(219724) <> 0))
                             Support.Holder009.Invoke(txtLineAmountGPCS, (Support.ResourceReader.ReadInt32(219728) <> 0))
@@ -85,7 +85,7 @@ Partial Public Class arReceiptA410
                             Support.SlotHolder053.Invoke(Me.txtLineAmountProductTax, (Support.ResourceReader.ReadInt32(219736) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountGSTax, (Support.ResourceReader.ReadInt32(219740) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountPSTax, (Support.ResourceReader.ReadInt32(219744) <> 0))
-                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtAccountNumber))
+                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtBankAccountNo))
                             Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmount, Support.Holder045.Invoke(.txtLineAmount))
                             Support.Holder009.Invoke(txtLineAmountLineAllowance, (Support.ResourceReader.ReadInt32(219748) <> 0))
                             Support.Holder009.Invoke(txtLineAmountGPCS, (Support.ResourceReader.ReadInt32(219752) <> 0))
@@ -94,7 +94,7 @@ Partial Public Class arReceiptA410
                             Support.SlotHolder053.Invoke(Me.txtLineAmountProductTax, (Support.ResourceReader.ReadInt32(219760) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountGSTax, (Support.ResourceReader.ReadInt32(219764) <> 0))
                             Support.SlotHolder053.Invoke(Me.txtLineAmountPSTax, (Support.ResourceReader.ReadInt32(219768) <> 0))
-                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtAccountNumber))
+                            Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmountAccount, Support.Holder116.Invoke(.txtBankAccountNo))
                             Support.ProtectedSelfHolder040.Invoke(Me.txtLineAmount, Support.Holder045.Invoke(.txtLineAmount))
                             Support.Holder009.Invoke(txtLineAmountLineAllowance, (Support.ResourceReader.ReadInt32(219772) <> 0))
                             Support.Holder009.Invoke(txtLineAmountGPCS, (Support.ResourceReader.ReadInt32(219776) <> 0))

@@ -10,7 +10,7 @@ Partial Public Class arReceiptA410
     ''' the currency caption, bank code, logo and header positions, company and client text, and
     ''' optional field visibility.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Dim phoneLine As String
         Dim webLine As String
         Dim parts As String()
@@ -258,8 +258,8 @@ Partial Public Class arReceiptA410
 
         ' The form is read once here, so every client, amount and date field below comes from the
         ' same instance.
-        invoiceForm = ReportContext.ActiveDocument.frmInvoiceDetail
-        ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
+        invoiceForm = ReportContext.ActiveDocument.InvoiceDetail
+        ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
         ' The copy field gets the same client text through a different setter. Its visibility is
         ' decided later by chkShowClientCopy, so its text is set even when it ends up hidden.
         ClosingHolder.Apply(txtClientCopy, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
@@ -267,20 +267,20 @@ Partial Public Class arReceiptA410
 
         ' The field is cleared explicitly when the test fails, so no earlier client address stays
         ' on the line.
-        flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm.txtClientAddress), ResourceReader.ReadInt32(220344), ResourceReader.ReadInt32(220348) <> 0)
+        flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm._customerAddressTextBox), ResourceReader.ReadInt32(220344), ResourceReader.ReadInt32(220348) <> 0)
         If flag Then
-            ProtectedSelfHolder040.Apply(txtClientAddress, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClientAddress)))
+            ProtectedSelfHolder040.Apply(txtClientAddress, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerAddressTextBox)))
         Else
             ProtectedSelfHolder040.Apply(txtClientAddress, "")
         End If
 
-        ProtectedSelfHolder040.Apply(txtCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtCity))))
+        ProtectedSelfHolder040.Apply(txtCity, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerAmphurTextBox))))
         ProtectedSelfHolder040.Apply(txtPhone, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtPhone))))
         ProtectedSelfHolder040.Apply(txtVatNumber, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtVat)))
 
         ' The test is on the client city, but the text comes from the address box. When the test
         ' fails, txtAddressDetail is not cleared.
-        flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm.txtCity), ResourceReader.ReadInt32(220352), ResourceReader.ReadInt32(220356) <> 0)
+        flag = SlotHolder078.Invoke(PloverHolder.Apply(invoiceForm._customerAmphurTextBox), ResourceReader.ReadInt32(220352), ResourceReader.ReadInt32(220356) <> 0)
         If flag Then ProtectedSelfHolder040.Apply(txtAddressDetail, Holder045.Apply(invoiceForm.txtAddress))
 
         ProtectedSelfHolder040.Apply(txtAmount, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTotal)))

@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptForm5Layer
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub BindInvoiceDetailFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BindInvoiceDetailFields(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         Dim phoneLine, contactLine As String
         Dim parts As String()
         Dim invoiceDetail As frmInvoiceDetail
@@ -218,11 +218,11 @@ Partial Public Class arReceiptForm5Layer
             ProtectedSelfHolder040.Apply(txtCustomerAddress2, Holder045.Apply(invoiceDetail.txtCompanyAddress))
         End If
         ProtectedSelfHolder040.Apply(txtCustomerPhone, DayHolder.Invoke("", Holder045.Apply(invoiceDetail.txtPhone)))
-        condition = If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtMobile)), "", ResourceReader.ReadInt32(221940) <> 0) = ResourceReader.ReadInt32(221944), 1, 0) = ResourceReader.ReadInt32(221948)
+        condition = If(SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._telephoneTextBox)), "", ResourceReader.ReadInt32(221940) <> 0) = ResourceReader.ReadInt32(221944), 1, 0) = ResourceReader.ReadInt32(221948)
         If condition Then
             ' Reads txtCustomerPhone back, so it has to follow the assignment above, or the
             ' mobile number would be appended to stale text.
-            ProtectedSelfHolder040.Apply(txtCustomerPhone, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerPhone), StringTable2.GetString(326948), SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtMobile))))
+            ProtectedSelfHolder040.Apply(txtCustomerPhone, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerPhone), StringTable2.GetString(326948), SelfHolder042.Invoke(Holder045.Apply(invoiceDetail._telephoneTextBox))))
         End If
         ProtectedSelfHolder040.Apply(txtInvoiceNo, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtBillNo)))
         ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceDetail.txtReference)))

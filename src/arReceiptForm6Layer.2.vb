@@ -9,7 +9,7 @@ Partial Public Class arReceiptForm6Layer
     ''' Fills the detail fields from item grid row _rowCount. Each call reads one row and then moves
     ''' _rowCount on, so the fields always match the row being printed.
     ''' </summary>
-    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 
         ProtectedSelfHolder040.Invoke(Me.txtNo, DayHolder.Call(SelfHolder007.Call(_pageIndex), StringTable2.GetString(3425)))
 

@@ -25,7 +25,7 @@ Partial Public Class arReceiptForm6Layer
 	''' This fills the receipt header each time the detail section is formatted. It reads the
 	''' company profile from RecordStore.Product and the entry values from the open invoice form.
 	''' </summary>
-	Private Sub FormatDetailSection(sender As Object, e As EventArgs)
+	Private Sub FormatDetailSection(sender As Object, e As EventArgs) Handles Detail.Format
 		Dim strPhone As String, strEmail As String
 		Dim strParts As String()
 		Dim frmInvoice As frmInvoiceDetail
@@ -220,19 +220,19 @@ Partial Public Class arReceiptForm6Layer
 		ProtectedSelfHolder040.Apply(txtNumber, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtNumber)))
 		ProtectedSelfHolder040.Apply(txtParty, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtParty))))
 		ProtectedSelfHolder040.Apply(txtPartyDetail, DayHolder.Invoke("", SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtPartyDetail))))
-		ProtectedSelfHolder040.Apply(txtTotal, DayHolder.Invoke("", Holder045.Apply(frmInvoice.txtAmount)))
+		ProtectedSelfHolder040.Apply(txtTotal, DayHolder.Invoke("", Holder045.Apply(frmInvoice._grandTotalTextBox)))
 		' txtPartyAddress is written only when the test on txtParty passes. Otherwise this handler
 		' leaves it untouched.
 		blnResult = SlotHolder078.Invoke(PloverHolder.Apply(frmInvoice.txtParty), ResourceReader.ReadInt32(223452), ResourceReader.ReadInt32(223456) <> 0)
 		If blnResult Then ProtectedSelfHolder040.Apply(txtPartyAddress, Holder045.Apply(frmInvoice.txtAddress))
 		ProtectedSelfHolder040.Apply(txtPaymentMode, DayHolder.Invoke("", Holder045.Apply(frmInvoice.txtMode)))
-		ProtectedSelfHolder040.Apply(txtBankName, DayHolder.Invoke("", Holder045.Apply(frmInvoice.txtBank)))
-		ProtectedSelfHolder040.Apply(txtNarration, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtDescription)))
+		ProtectedSelfHolder040.Apply(txtBankName, DayHolder.Invoke("", Holder045.Apply(frmInvoice._bankComboBox)))
+		ProtectedSelfHolder040.Apply(txtNarration, SelfHolder042.Invoke(Holder045.Apply(frmInvoice._remarkTextBox)))
 		ProtectedSelfHolder040.Apply(txtWords, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtWords)))
 		' The entry date passes through several conversions before formatting, while the cheque
 		' date is formatted directly. The two can therefore differ in form for the same day.
 		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(frmInvoice.dtpDate)))), ResourceReader.ReadInt32(223460))))
-		ProtectedSelfHolder040.Apply(txtChequeDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(frmInvoice.dtpChequeDate), ResourceReader.ReadInt32(223464))))
+		ProtectedSelfHolder040.Apply(txtChequeDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(frmInvoice._datePaidPicker), ResourceReader.ReadInt32(223464))))
 
 		' chkShowDate picks which of two stored flags is passed to Holder009 for txtDate.
 		blnResult = BoolConverter.Apply(frmInvoice.chkShowDate)

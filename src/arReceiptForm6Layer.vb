@@ -43,21 +43,21 @@ Partial Public Class arReceiptForm6Layer
 
 #End Region
 
-    Private Sub FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+    Private Sub FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
         ' _pageIndex is a field, so this count keeps growing across every FetchData call on this
         ' report instance.
         _pageIndex = _pageIndex + ResourceReader.ReadInt32(222784)
-        ' The limit is re-read from the main form's active row on every fetch, so the cut-off
-        ' follows whichever row is active at that moment. The test is strictly greater-than, so a
+        ' The limit is re-read from the invoice window's item grid on every fetch, so the cut-off
+        ' follows however many rows it holds at that moment. The test is strictly greater-than, so a
         ' fetch whose count equals the limit still takes the second branch.
-        If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.MainForm.ActiveRow) Then
+        If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.InvoiceDetail._dataGridView) Then
             InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222788)))
         Else
             InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222792)))
         End If
     End Sub
 
-    Private Sub ToggleAlternateRow(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub ToggleAlternateRow(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Detail.Format
         ' The comparison yields 1 or 0 and tests that flag against a stored value. One branch
         ' resets the counter and the other advances it, so _instanceCount cycles instead of
         ' growing without bound.
@@ -68,7 +68,7 @@ Partial Public Class arReceiptForm6Layer
         End If
     End Sub
 
-    Private Sub InitializePageAndClearFields(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub InitializePageAndClearFields(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         'LAYOUT DECLARAIONS-START
         Dim settings As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
         FlightHolder.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222812)))
@@ -81,7 +81,7 @@ Partial Public Class arReceiptForm6Layer
         Support.ContextMenu.Invoke(settings, CType(ResourceReader.ReadInt32(222836), PageOrientation))
         ' Only one bin value triggers the paper change. Every other bin keeps the margins and
         ' orientation set above.
-        Dim printerBin As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.MainForm.PrinterBin)
+        Dim printerBin As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.Settings.PrinterBin)
         If printerBin = ResourceReader.ReadInt32(222840) Then
             ' The two size values are written after the paper kind for this bin, so they are the
             ' last ones applied.

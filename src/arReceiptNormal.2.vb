@@ -9,7 +9,7 @@ Partial Public Class arReceiptNormal
     ''' InvoiceForm is Nothing, the first access throws NullReferenceException. A field that no
     ''' taken branch reaches keeps its earlier content. sender and e are not read.
     ''' </summary>
-    Private Sub PopulateReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PopulateReceiptFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim addressSuffix, contactText As String
         Dim parts As String()
         Dim invoiceForm As frmInvoiceDetail
@@ -29,9 +29,9 @@ Partial Public Class arReceiptNormal
         Else
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceForm.cboReceiptType)
                 Case 0
-                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 1
-                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomTitle)))
+                    TextSetter.Invoke(txtReceiptTitle, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
             End Select
         End If
 
@@ -234,9 +234,9 @@ Partial Public Class arReceiptNormal
         ClosingHolder.Invoke(txtCustomerSignature, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtCustomerName)))
         ' When the amount test fails, the field is cleared to an empty string rather than left
         ' with its layout text.
-        condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm.txtAmount), ResourceReader.ReadInt32(225956), ResourceReader.ReadInt32(225960) <> 0)
+        condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm._grandTotalTextBox), ResourceReader.ReadInt32(225956), ResourceReader.ReadInt32(225960) <> 0)
         If condition Then
-            ProtectedSelfHolder040.Invoke(txtAmount, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtAmount)))
+            ProtectedSelfHolder040.Invoke(txtAmount, SelfHolder042.Run(Holder045.Invoke(invoiceForm._grandTotalTextBox)))
         Else
             ProtectedSelfHolder040.Invoke(txtAmount, "")
         End If
@@ -264,25 +264,25 @@ Partial Public Class arReceiptNormal
         ' The branches append cheque number and bank name together, cheque number alone, or bank
         ' name alone, each after its own string-table label. When no branch appends anything, the
         ' text from the line above stays as it is.
-        condition = If(SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtChequeNumber), "", ResourceReader.ReadInt32(226000) <> 0) = ResourceReader.ReadInt32(226004), 1, 0) = ResourceReader.ReadInt32(226008) And If(SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtBankName), "", ResourceReader.ReadInt32(226012) <> 0) = ResourceReader.ReadInt32(226016), 1, 0) = ResourceReader.ReadInt32(226020)
+        condition = If(SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankRefTextBox), "", ResourceReader.ReadInt32(226000) <> 0) = ResourceReader.ReadInt32(226004), 1, 0) = ResourceReader.ReadInt32(226008) And If(SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankComboBox), "", ResourceReader.ReadInt32(226012) <> 0) = ResourceReader.ReadInt32(226016), 1, 0) = ResourceReader.ReadInt32(226020)
         If condition Then
             parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(226024))
             parts(ResourceReader.ReadInt32(226028)) = TextConverter.Invoke(txtPaymentDetails)
             parts(ResourceReader.ReadInt32(226032)) = StringTable2.GetString(327459)
-            parts(ResourceReader.ReadInt32(226036)) = Holder045.Invoke(invoiceForm.txtChequeNumber)
+            parts(ResourceReader.ReadInt32(226036)) = Holder045.Invoke(invoiceForm._bankRefTextBox)
             parts(ResourceReader.ReadInt32(226040)) = StringTable2.GetString(327476)
             parts(ResourceReader.ReadInt32(226044)) = Holder045.Invoke(invoiceForm.txtBankName)
             ProtectedSelfHolder040.Invoke(txtPaymentDetails, SharedHolder031.Run(parts))
         Else
-            condition = If(SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtChequeNumber), "", ResourceReader.ReadInt32(226048) <> 0) = ResourceReader.ReadInt32(226052), 1, 0) = ResourceReader.ReadInt32(226056) And SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtBankName), "", ResourceReader.ReadInt32(226060) <> 0) = ResourceReader.ReadInt32(226064)
+            condition = If(SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankRefTextBox), "", ResourceReader.ReadInt32(226048) <> 0) = ResourceReader.ReadInt32(226052), 1, 0) = ResourceReader.ReadInt32(226056) And SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankComboBox), "", ResourceReader.ReadInt32(226060) <> 0) = ResourceReader.ReadInt32(226064)
             If condition Then
-                ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Run(TextConverter.Invoke(txtPaymentDetails), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm.txtChequeNumber)))
+                ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Run(TextConverter.Invoke(txtPaymentDetails), StringTable2.GetString(327459), Holder045.Invoke(invoiceForm._bankRefTextBox)))
             Else
-                condition = SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtChequeNumber), "", ResourceReader.ReadInt32(226068) <> 0) = ResourceReader.ReadInt32(226072) And If(SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtBankName), "", ResourceReader.ReadInt32(226076) <> 0) = ResourceReader.ReadInt32(226080), 1, 0) = ResourceReader.ReadInt32(226084)
+                condition = SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankRefTextBox), "", ResourceReader.ReadInt32(226068) <> 0) = ResourceReader.ReadInt32(226072) And If(SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankComboBox), "", ResourceReader.ReadInt32(226076) <> 0) = ResourceReader.ReadInt32(226080), 1, 0) = ResourceReader.ReadInt32(226084)
                 If condition Then
                     ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Run(TextConverter.Invoke(txtPaymentDetails), StringTable2.GetString(327476), Holder045.Invoke(invoiceForm.txtBankName)))
                 Else
-                    condition = SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtChequeNumber), "", ResourceReader.ReadInt32(226088) <> 0) = ResourceReader.ReadInt32(226092) And SlotHolder106.Run(Holder045.Invoke(invoiceForm.txtBankName), "", ResourceReader.ReadInt32(226096) <> 0) = ResourceReader.ReadInt32(226100)
+                    condition = SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankRefTextBox), "", ResourceReader.ReadInt32(226088) <> 0) = ResourceReader.ReadInt32(226092) And SlotHolder106.Run(Holder045.Invoke(invoiceForm._bankComboBox), "", ResourceReader.ReadInt32(226096) <> 0) = ResourceReader.ReadInt32(226100)
                     If condition Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, TextConverter.Invoke(txtPaymentDetails))
                 End If
             End If

@@ -12,7 +12,7 @@ Partial Public Class arReceiptNormal
     ''' Each call reads the grid row at index _rowCount and advances it at the end, so detail
     ''' records must not outnumber the grid rows, or the row lookup fails.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatDetail(ByVal sender As Object, ByVal e As EventArgs) Handles DetailSection.Format
         txtPage.Text = CStr(_currentPage) & StringTable2.GetString(3425)
         With ReportContext.ActiveDocument.frmInvoiceDetail
             If .chkCombineDescription.Checked Then
@@ -56,7 +56,7 @@ Partial Public Class arReceiptNormal
         _rowCount += ResourceReader.ReadInt32(225424)
     End Sub
 
-    Private Sub FormatHeader(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatHeader(ByVal sender As Object, ByVal e As EventArgs) Handles PageHeaderSection.Format
         ' While txtPage is still empty, the total, words and note stay blank.
         If txtPage.Text = "" Then
             With ReportContext.ActiveDocument.frmInvoiceDetail

@@ -10,7 +10,7 @@ Partial Public Class arReceiptNormal1
     ''' active invoice screen's controls and the product record again, so the printout follows the
     ''' screen as it is when printing.
     ''' </summary>
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
         Dim phones, faxes As String
         Dim parts() As String
         Dim condition As Boolean = (If(BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.chkCustomTitle), 1, 0) = ResourceReader.ReadInt32(228068))
@@ -28,9 +28,9 @@ Partial Public Class arReceiptNormal1
             ' title is set at all. Values other than 0 or 1 set none.
             Select Case ReceiptHolder.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.cboTitleType)
                 Case 0
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCustomTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                 Case 1
-                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCustomTitle)))
+                    TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
             End Select
         End If
 
@@ -227,9 +227,9 @@ Partial Public Class arReceiptNormal1
             ' txtCancelledNumber always gets the invoice number. Whether it prints is decided by
             ' chkCancelled further down.
             ClosingHolder.Apply(txtCancelledNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
-            test = SlotHolder078.Invoke(PloverHolder.Apply(.cboCustomer), ResourceReader.ReadInt32(228568), ResourceReader.ReadInt32(228572) <> 0)
+            test = SlotHolder078.Invoke(PloverHolder.Apply(._customerNameTextBox), ResourceReader.ReadInt32(228568), ResourceReader.ReadInt32(228572) <> 0)
             If test Then
-                ProtectedSelfHolder040.Apply(txtCustomerCode, SelfHolder042.Invoke(Holder045.Apply(.cboCustomer)))
+                ProtectedSelfHolder040.Apply(txtCustomerCode, SelfHolder042.Invoke(Holder045.Apply(._customerNameTextBox)))
             Else
                 ' Cleared explicitly so the code field never keeps text from an earlier formatting
                 ' of this section.
@@ -256,25 +256,25 @@ Partial Public Class arReceiptNormal1
             If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, Holder045.Apply(.txtAddress))
             ' City and post code are appended with their own separators, covering both, city
             ' alone, or post code alone. The last branch keeps the text unchanged.
-            test = (If(SlotHolder106.Invoke(Holder045.Apply(.txtCity), "", ResourceReader.ReadInt32(228612) <> 0) = ResourceReader.ReadInt32(228616), 1, 0) = ResourceReader.ReadInt32(228620)) And (If(SlotHolder106.Invoke(Holder045.Apply(.txtPostCode), "", ResourceReader.ReadInt32(228624) <> 0) = ResourceReader.ReadInt32(228628), 1, 0) = ResourceReader.ReadInt32(228632))
+            test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228612) <> 0) = ResourceReader.ReadInt32(228616), 1, 0) = ResourceReader.ReadInt32(228620)) And (If(SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228624) <> 0) = ResourceReader.ReadInt32(228628), 1, 0) = ResourceReader.ReadInt32(228632))
             If test Then
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(228636))
                 parts(ResourceReader.ReadInt32(228640)) = TextConverter.Apply(txtCustomerLocation)
                 parts(ResourceReader.ReadInt32(228644)) = StringTable2.GetString(327459)
-                parts(ResourceReader.ReadInt32(228648)) = Holder045.Apply(.txtCity)
+                parts(ResourceReader.ReadInt32(228648)) = Holder045.Apply(._customerAmphurTextBox)
                 parts(ResourceReader.ReadInt32(228652)) = StringTable2.GetString(327476)
                 parts(ResourceReader.ReadInt32(228656)) = Holder045.Apply(.txtPostCode)
                 ProtectedSelfHolder040.Apply(txtCustomerLocation, SharedHolder031.Invoke(parts))
             Else
-                test = (If(SlotHolder106.Invoke(Holder045.Apply(.txtCity), "", ResourceReader.ReadInt32(228660) <> 0) = ResourceReader.ReadInt32(228664), 1, 0) = ResourceReader.ReadInt32(228668)) And (SlotHolder106.Invoke(Holder045.Apply(.txtPostCode), "", ResourceReader.ReadInt32(228672) <> 0) = ResourceReader.ReadInt32(228676))
+                test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228660) <> 0) = ResourceReader.ReadInt32(228664), 1, 0) = ResourceReader.ReadInt32(228668)) And (SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228672) <> 0) = ResourceReader.ReadInt32(228676))
                 If test Then
-                    ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327459), Holder045.Apply(.txtCity)))
+                    ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327459), Holder045.Apply(._customerAmphurTextBox)))
                 Else
-                    test = (SlotHolder106.Invoke(Holder045.Apply(.txtCity), "", ResourceReader.ReadInt32(228680) <> 0) = ResourceReader.ReadInt32(228684)) And (If(SlotHolder106.Invoke(Holder045.Apply(.txtPostCode), "", ResourceReader.ReadInt32(228688) <> 0) = ResourceReader.ReadInt32(228692), 1, 0) = ResourceReader.ReadInt32(228696))
+                    test = (SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228680) <> 0) = ResourceReader.ReadInt32(228684)) And (If(SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228688) <> 0) = ResourceReader.ReadInt32(228692), 1, 0) = ResourceReader.ReadInt32(228696))
                     If test Then
                         ProtectedSelfHolder040.Apply(txtCustomerLocation, InstanceHolder095.Invoke(TextConverter.Apply(txtCustomerLocation), StringTable2.GetString(327476), Holder045.Apply(.txtPostCode)))
                     Else
-                        test = (SlotHolder106.Invoke(Holder045.Apply(.txtCity), "", ResourceReader.ReadInt32(228700) <> 0) = ResourceReader.ReadInt32(228704)) And (SlotHolder106.Invoke(Holder045.Apply(.txtPostCode), "", ResourceReader.ReadInt32(228708) <> 0) = ResourceReader.ReadInt32(228712))
+                        test = (SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228700) <> 0) = ResourceReader.ReadInt32(228704)) And (SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228708) <> 0) = ResourceReader.ReadInt32(228712))
                         ' This writes the control's own text back without change.
                         If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, TextConverter.Apply(txtCustomerLocation))
                     End If

@@ -9,7 +9,7 @@ Partial Public Class arReceiptNormal2
     ''' Runs once per printed line and reads the grid row at _rowIndex, so each call prints the next
     ''' row only because the index advances at the end.
     ''' </summary>
-    Private Sub FormatReceiptLines(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatReceiptLines(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailSection.Format
 
         txtLineNumber.Text = CStr(_currentPage) & Global.Support.StringTable2.GetString(3425)
         With My.Forms.frmInvoiceDetail
@@ -26,7 +26,7 @@ Partial Public Class arReceiptNormal2
             txtQuantity.Text = Format(CDbl(.dgvItems.Rows(_rowIndex).Cells(Global.Support.ResourceReader.ReadInt32(230880)).Value), Global.Support.StringTable2.GetString(9062))
             txtUnit.Text = Trim(CStr(.dgvItems.Rows(_rowIndex).Cells(Global.Support.ResourceReader.ReadInt32(230884)).Value))
         End With
-        If My.Forms.frmInvoiceDetail.chkShowPrices.Checked Then
+        If My.Forms.frmInvoiceDetail._chkPrintMoney.Checked Then
             With My.Forms.frmInvoiceDetail
                 txtUnitPrice.Text = Format(CDbl(.dgvItems.Rows(_rowIndex).Cells(Global.Support.ResourceReader.ReadInt32(230888)).Value), Global.Support.StringTable2.GetString(9062))
                 If My.Forms.frmInvoiceDetail.rdoDiscountAmount.Checked Then

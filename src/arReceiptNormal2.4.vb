@@ -1,3 +1,6 @@
+Imports EnumCompanyGop = BelriRia.Common.EnumGroupOfComapny
+Imports EnumGroupOfComapny_Common = BelriRia.Common.EnumGroupOfComapny
+
 Partial Public Class arReceiptNormal2
     Inherits DataDynamics.ActiveReports.ActiveReport
 
@@ -6,13 +9,13 @@ Partial Public Class arReceiptNormal2
     ''' details, tax labels, the item row, payment lines and amounts in words. Later blocks
     ''' overwrite labels set by earlier ones, so the order of the blocks decides what prints.
     ''' </summary>
-    Private Sub Section_Format(sender As Object, e As System.EventArgs)
+    Private Sub Section_Format(sender As Object, e As System.EventArgs) Handles PageHeaderSection.Format
         Dim invoiceRow As frmInvoiceDetail.InvoiceEntryDataTable
 
         ' InStr tests whether the group name appears inside the Warlock name, so an exact match or
         ' any shorter name contained in it qualifies. A Company value other than 0 or 1 leaves the
         ' title unchanged.
-        If InStr(Common.gEnumGroupOfComapny.Warlock.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
+        If InStr(Common.EnumGroupOfComapny.Warlock.ToString, Common.gObjClass.GroupEnumCompany.ToString) > 0 Then
             Select Case Common.gObjClass.Company
                 Case 0
                     txTitle.Text = gResourcesUI.GetString("InvoiceReportTitleMock")
@@ -38,7 +41,7 @@ Partial Public Class arReceiptNormal2
                 lblCopy.Visible = False
             End If
         End If
-        If Common.gEnumGroupOfComapny.Warlock.ToString.Contains(compName) Then
+        If Common.EnumGroupOfComapny.Warlock.ToString.Contains(compName) Then
             ' The rate is split evenly, so an mTaxRate of 18 shows 9 for SGST and 9 for CGST.
             lblTax1.Text = gResourcesInvoice.GetString("InvoicePrintSGST") & Common.ObjectToString(CurrentActiveReports.mTaxRate / 2)
             lblTax2.Text = gResourcesInvoice.GetString("InvoicePrintCGST") & Common.ObjectToString(CurrentActiveReports.mTaxRate / 2)
@@ -607,6 +610,21 @@ Partial Public Class arReceiptNormal2
         ' box had before this line.
         txInWordLine1.Width = 6.124
 
+    End Sub
+
+    ''' <summary>
+    ''' Puts the title and the VIN, way bill and bilty fields back at their layout positions.
+    ''' </summary>
+    Private Sub SetLeftDefault()
+        lblTitle.Left = 2.5
+        lblVIN.Left = 0
+        tbxVINValues.Left = 2.5
+        lblWayBill.Left = 5.0
+        tbxWayBillNoValue.Left = 0
+        lblBiltyDate.Left = 2.5
+        tbxBiltyDate.Left = 5.0
+        lblBiltyNo.Left = 0
+        tbxBiltyNoValue.Left = 2.5
     End Sub
 
 End Class

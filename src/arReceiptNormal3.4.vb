@@ -5,7 +5,7 @@ Imports Support
 Partial Public Class arReceiptNormal3
     Inherits ActiveReport
 
-    Private Sub FormatDetail(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatDetail(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageHeaderBand.Format
 
         ' Blank receipt: only the amount and remark fields are cleared. Logo, caption and payment
         ' date keep whatever they already hold.
@@ -45,7 +45,7 @@ Partial Public Class arReceiptNormal3
                     Me.txtBalance.Text = Format(CDbl(oFrm.txtTotalAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtDeposit.Text), StringTable2.GetString(9062))
                 End If
 
-                Me.txtAmountPaid.Text = Format(CDbl(oFrm.txtAmountPaid.Text), StringTable2.GetString(9062))
+                Me.txtAmountPaid.Text = Format(CDbl(oFrm._signMoneyTextBox.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted paid amount, so they follow the value as
                 ' printed.
                 Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(Me.txtAmountPaid.Text)))

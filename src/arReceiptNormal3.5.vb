@@ -7,7 +7,7 @@ Partial Public Class arReceiptNormal3
     ''' Fills the receipt header from RecordStore.Product and the open invoice form. Later steps
     ''' read text written by earlier ones, so the order of the blocks matters.
     ''' </summary>
-    Private Sub OnReportStart2(sender As Object, e As EventArgs)
+    Private Sub OnReportStart2(sender As Object, e As EventArgs) Handles Me.ReportStart
         Dim companyContact As String
         Dim companyWeb As String
         Dim parts As String()
@@ -255,7 +255,7 @@ Partial Public Class arReceiptNormal3
             Holder009.Invoke(lblClientTaxId, ResourceReader.ReadInt32(234284) <> 0)
             Holder009.Invoke(txtClientTaxId, ResourceReader.ReadInt32(234288) <> 0)
         End If
-        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Execute("", Holder045.Invoke(invoiceForm.txtCity)))
+        ProtectedSelfHolder040.Invoke(txtClientCity, DayHolder.Execute("", Holder045.Invoke(invoiceForm._customerAmphurTextBox)))
 
         condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.txtClientName), CObj(ResourceReader.ReadInt32(234292)), ResourceReader.ReadInt32(234296) <> 0)
         If condition Then ProtectedSelfHolder040.Invoke(txtClientPhone, Holder045.Invoke(invoiceForm.txtCompanyAddress))

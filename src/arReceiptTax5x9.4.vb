@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class arReceiptTax5x9
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub PopulateReceiptTaxFields(sender As Object, e As EventArgs)
+    Private Sub PopulateReceiptTaxFields(sender As Object, e As EventArgs) Handles FooterBand.Format
         ' Without an invoice number only the figures and reference are cleared; the discount
         ' label, remarks and payment fields keep whatever they last held.
         If Me.txtInvoiceNo.Text = "" Then
@@ -75,7 +75,7 @@ Partial Public Class arReceiptTax5x9
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237012) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237016) <> 0
                             Me.txtBankName.Text = .cboBank.Text
-                            Me.txtChequeNo.Text = .txtChequeNo.Text
+                            Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237020) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237024) <> 0
                         Case 3
@@ -84,7 +84,7 @@ Partial Public Class arReceiptTax5x9
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237036) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237040) <> 0
                             Me.txtBankName.Text = .cboBank.Text
-                            Me.txtChequeNo.Text = .txtChequeNo.Text
+                            Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237044) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237048) <> 0
                         Case 4
@@ -93,7 +93,7 @@ Partial Public Class arReceiptTax5x9
                             Me.lblPaymentRef.Visible = ResourceReader.ReadInt32(237060) <> 0
                             Me.txtPaymentRef.Visible = ResourceReader.ReadInt32(237064) <> 0
                             Me.txtBankName.Text = .cboBank.Text
-                            Me.txtChequeNo.Text = .txtChequeNo.Text
+                            Me.txtChequeNo.Text = .txtChequeNumber.Text
                             Me.lblBankName.Visible = ResourceReader.ReadInt32(237068) <> 0
                             Me.lblChequeNo.Visible = ResourceReader.ReadInt32(237072) <> 0
                     End Select

@@ -8,7 +8,7 @@ Partial Public Class arReceiptTax5x9
     ''' ReportContext.ActiveDocument.InvoiceDetail is used throughout without a null check, so
     ''' that form must exist before this runs.
     ''' </summary>
-    Private Sub FillReceiptTaxFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FillReceiptTaxFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim strPhone As String
         Dim strEmail As String
         Dim strBankName As String
@@ -57,7 +57,7 @@ Partial Public Class arReceiptTax5x9
         Else
             ' This table subtracts its own base (237224), not the one used above. Cases 0, 1,
             ' 2 and 5 show the same fixed strings as the first table. Cases 3, 4, 6, 7 and 8
-            ' take the heading from the invoice screen's txtTitle instead.
+            ' take the heading from the invoice screen's _headerBillOneTextBox instead.
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvoiceDetail.cmbTitleType) - ConstantTable.ReadInt32(237224)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
@@ -71,22 +71,22 @@ Partial Public Class arReceiptTax5x9
                 Case 3
                     ' The title text box is read at print time, so whatever is typed on the
                     ' invoice screen at that moment is what gets printed.
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237252), CType(ConstantTable.ReadInt32(237256), FontStyle)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237260), CType(ConstantTable.ReadInt32(237264), FontStyle)))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237268), CType(ConstantTable.ReadInt32(237272), FontStyle)))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237276), CType(ConstantTable.ReadInt32(237280), FontStyle)))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237284), CType(ConstantTable.ReadInt32(237288), FontStyle)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Apply(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Apply(StringTable2.GetString(295511), ConstantTable.ReadSingle(237292), CType(ConstantTable.ReadInt32(237296), FontStyle)))
             End Select
         End If
@@ -273,7 +273,7 @@ Partial Public Class arReceiptTax5x9
         ' From here on everything is read from the invoice screen at print time. Nothing is
         ' taken from stored invoice data.
         ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Apply(Holder045.Invoke(frm.txtReceiptNo)))
-        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(frm.txtAmount))))
+        ProtectedSelfHolder040.Invoke(txtAmount, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(frm._grandTotalTextBox))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Apply("", SelfHolder042.Apply(Holder045.Invoke(frm.txtAmountInWords))))
         ProtectedSelfHolder040.Invoke(txtPaymentMode, DayHolder.Apply("", Holder045.Invoke(frm.cmbPaymentMode)))
         ' The cheque number and bank name are held in locals so a prefix can be added before
@@ -298,13 +298,13 @@ Partial Public Class arReceiptTax5x9
         ' Payment details are written only when the SlotHolder078 test on the amount passes.
         ' Otherwise txtPaymentDetails keeps whatever it held before. The text uses the
         ' prefixed cheque number and bank name, so the block above must run first.
-        blnCheck = SlotHolder078.Apply(PloverHolder.Invoke(frm.txtAmount), CObj(ConstantTable.ReadInt32(237776)), ConstantTable.ReadInt32(237780) <> 0)
-        If blnCheck Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Apply(Holder045.Invoke(frm.txtDetails), strChequeNo, strBankName))
+        blnCheck = SlotHolder078.Apply(PloverHolder.Invoke(frm._grandTotalTextBox), CObj(ConstantTable.ReadInt32(237776)), ConstantTable.ReadInt32(237780) <> 0)
+        If blnCheck Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Apply(Holder045.Invoke(frm._remarkTextBox), strChequeNo, strBankName))
         ' The receipt date goes through GuaranteeHolder, SelfHolder042 and InstanceHolder070
         ' before it is formatted. The cheque date below is formatted directly from the picker.
         ' Each uses its own DateFormat entry.
         ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(frm.dtpReceiptDate)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
-        ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(frm.dtpChequeDate), CType(ConstantTable.ReadInt32(237788), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(frm._datePaidPicker), CType(ConstantTable.ReadInt32(237788), DateFormat))))
 
         ' When this test fails, txtRemarks is not assigned in this method.
         blnCheck = If(SlotHolder106.Apply(Holder045.Invoke(frm.txtRemarks), "", ConstantTable.ReadInt32(237792) <> 0) = ConstantTable.ReadInt32(237796), 1, 0) = ConstantTable.ReadInt32(237800)

@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA402
     ''' title, company name and currency fields are set on every path. The amount fields are blanked
     ''' when the invoice-number test passes.
     ''' </summary>
-    Private Sub PopulateReceiptTax(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PopulateReceiptTax(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Dim formRef As frmInvoiceDetail
         Dim detailForm As frmInvoiceDetail
         Dim documentType As Integer
@@ -69,7 +69,7 @@ Partial Public Class arReceiptTaxA402
             If BoolConverter.Apply(detailForm.chkShowRemarks) Then
                 ' Remarks appear only when the form asks for them. Otherwise the field is cleared,
                 ' so text from an earlier print never carries over.
-                ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", PolicyHolder.Apply(SelfHolder042.Invoke(Holder045.Apply(detailForm.txtRemarks), StringTable2.GetString(232), ""))))
+                ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", PolicyHolder.Apply(SelfHolder042.Invoke(Holder045.Apply(detailForm._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
                 ProtectedSelfHolder040.Apply(txtRemarks, "")
             End If

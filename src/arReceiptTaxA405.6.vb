@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA405
     ''' Fills the receipt from the active document's invoice detail form each time the handler
     ''' runs.
     ''' </summary>
-    Private Sub FillReceiptFields(sender As Object, e As EventArgs)
+    Private Sub FillReceiptFields(sender As Object, e As EventArgs) Handles _pageFooter1.Format
 
         Dim frmInvoiceDetailBlank As frmInvoiceDetail
         Dim frmInvoiceDetailX As frmInvoiceDetail
@@ -88,7 +88,7 @@ Partial Public Class arReceiptTaxA405
             End If
 
             If BoolConverter.Invoke(frmInvoiceDetailX.chkShowNotes) Then
-                ProtectedSelfHolder040.Invoke(Me.txtNotes, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(frmInvoiceDetailX.txtNotes), StringTable2.GetString(232), ""))))
+                ProtectedSelfHolder040.Invoke(Me.txtNotes, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(frmInvoiceDetailX._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
                 ProtectedSelfHolder040.Invoke(Me.txtNotes, "")
             End If

@@ -3,7 +3,12 @@ Partial Public Class arReceiptTaxA406
 
 #Region "Events"
 
-	Private Sub HandleDetailFormat(sender As Object, e As EventArgs)
+	''' <summary>
+	''' The line record the detail prints, read by field name; Nothing until the report is given one.
+	''' </summary>
+	Private rsData As Support.FieldRecord
+
+	Private Sub HandleDetailFormat(sender As Object, e As EventArgs) Handles DetailBand.Format
 
 		fldDescription.Text = Mid(rsData.Get_Fields("description"), 1, 50)
 		If Not frmInvoiceDetail.InstancePtr.blnOutofPage Then

@@ -7,7 +7,7 @@ Partial Public Class arReceiptTaxA406
     ''' Fills one receipt detail line from the current document and the company settings. It runs
     ''' once for each detail line.
     ''' </summary>
-    Private Sub FormatReceiptDetail(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub FormatReceiptDetail(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles PageFooter1.Format
         Dim clearedForm, detailForm As frmInvoiceDetail
         Dim typeIndex As Integer
         ' When this test on the invoice number matches, every amount box is cleared and the notes,
@@ -69,7 +69,7 @@ Partial Public Class arReceiptTaxA406
             End If
             condition = BoolConverter.Invoke(detailForm.ChkRemark)
             If condition Then
-                ProtectedSelfHolder040.Invoke(TxtRemark, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(detailForm.TxtRemark), StringTable2.GetString(232), ""))))
+                ProtectedSelfHolder040.Invoke(TxtRemark, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(detailForm._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
                 ProtectedSelfHolder040.Invoke(TxtRemark, "")
             End If

@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptTaxA410
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter.Format
         Dim receiptType As Integer
         ' The receipt number text is compared with an empty string. One outcome clears every
         ' amount field, and the other fills them from the active invoice form.
@@ -47,7 +47,7 @@ Partial Public Class arReceiptTaxA410
                 If BoolConverter.Apply(objDetail.chkShowNotes) Then
                     ' Notes appear only when chkShowNotes is checked. Otherwise the field is
                     ' emptied so no earlier text remains.
-                    ProtectedSelfHolder040.Apply(Me.txtNotes, DayHolder.Invoke("", PolicyHolder.Apply(SelfHolder042.Invoke(Holder045.Apply(objDetail.txtNotes), StringTable2.GetString(232), ""))))
+                    ProtectedSelfHolder040.Apply(Me.txtNotes, DayHolder.Invoke("", PolicyHolder.Apply(SelfHolder042.Invoke(Holder045.Apply(objDetail._remarkTextBox)), StringTable2.GetString(232), "")))
                 Else
                     ProtectedSelfHolder040.Apply(Me.txtNotes, "")
                 End If

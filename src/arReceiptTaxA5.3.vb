@@ -4,7 +4,7 @@ Imports DataDynamics.ActiveReports.Document
 Partial Public Class arReceiptTaxA5
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub HandleReportStart(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub HandleReportStart(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Left = CmToInch(Support.ResourceReader.ReadSingle(280636))
             .Margins.Right = Support.ResourceReader.ReadSingle(280640)
@@ -56,7 +56,7 @@ Partial Public Class arReceiptTaxA5
         txtDocumentTitle.Text = UCase(frmInvoiceDetail.lblDocumentTitle.Text)
     End Sub
 
-    Private Sub HandleDetailFormat(ByVal sender As Object, ByVal eArgs As System.EventArgs)
+    Private Sub HandleDetailFormat(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Detail.Format
         txtNumber.Text = _currentPage & Support.StringTable2.GetString(3425)
 
         With frmInvoiceDetail
@@ -80,13 +80,13 @@ Partial Public Class arReceiptTaxA5
             txtVatIDDetail.Text = Trim(CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280708)).Value))
         End With
 
-        If frmInvoiceDetail.chkShowPrices.Checked Then
+        If frmInvoiceDetail._chkPrintMoney.Checked Then
             With frmInvoiceDetail
                 txtPriceDetail.Text = Format(CDbl(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280712)).Value), Support.StringTable2.GetString(9062))
 
                 ' Checked shows the discount as a formatted amount. Otherwise the raw cell value
                 ' is shown with a fixed suffix appended.
-                If frmInvoiceDetail.chkDiscountAmount.Checked Then
+                If frmInvoiceDetail._discountBahtRadio.Checked Then
                     txtAmountDiscountDetail.Text = Format(CDbl(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280716)).Value), Support.StringTable2.GetString(9062))
                 Else
                     txtAmountDiscountDetail.Text = CStr(.grdLines.Rows(_detailCount).Cells(Support.ResourceReader.ReadInt32(280720)).Value & Support.StringTable2.GetString(10647))

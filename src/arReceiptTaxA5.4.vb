@@ -10,7 +10,7 @@ Partial Class arReceiptTaxA5
     ''' instead. Only the paths shown set visibility or text, so anything not assigned keeps its
     ''' design-time value.
     ''' </summary>
-    Private Sub OnReportStart2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportStart2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         If txtReference.Text = "" Then
             With frmInvoiceDetail
                 txtTotalHT.Text = ""
@@ -100,13 +100,13 @@ Partial Class arReceiptTaxA5
                 Else
                     ' Without tax, every amount field shows the same single form amount, and no
                     ' words are printed.
-                    txtTotalHT.Text = .txtAmount.Text
-                    txtDiscount.Text = .txtAmount.Text
+                    txtTotalHT.Text = ._grandTotalTextBox.Text
+                    txtDiscount.Text = ._grandTotalTextBox.Text
                     lblTaxRate.Text = StringTable2.GetString(295484) & .txtTaxRate.Text & StringTable2.GetString(10647)
-                    txtDeposit.Text = .txtAmount.Text
-                    txtRetention.Text = .txtAmount.Text
-                    txtNetAmount.Text = .txtAmount.Text
-                    txtTotalTTC.Text = .txtAmount.Text
+                    txtDeposit.Text = ._grandTotalTextBox.Text
+                    txtRetention.Text = ._grandTotalTextBox.Text
+                    txtNetAmount.Text = ._grandTotalTextBox.Text
+                    txtTotalTTC.Text = ._grandTotalTextBox.Text
                     txtAmountInWords.Text = ""
                 End If
 

@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA5
     ''' must still be open while the report formats. Values are taken as they stand at that
     ''' moment.
     ''' </summary>
-    Private Sub FormatReceiptPage(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormatReceiptPage(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
         Dim registrationText, customerPin, customerCity As String
         Dim parts As String()
         Dim invoiceForm As frmInvoiceDetail
@@ -66,25 +66,25 @@ Partial Public Class arReceiptTaxA5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(287197))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281092), ResourceReader.ReadInt32(281096)))
                 Case 3
-                    ' Cases 3, 4, 6, 7 and 8 take the title from txtTitle on the invoice
+                    ' Cases 3, 4, 6, 7 and 8 take the title from _headerBillOneTextBox on the invoice
                     ' screen. Only cases 0, 1, 2 and 5 share the fixed strings used by the tax
                     ' branch.
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281100), ResourceReader.ReadInt32(281104)))
                 Case 4
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281108), ResourceReader.ReadInt32(281112)))
                 Case 5
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(325741))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281116), ResourceReader.ReadInt32(281120)))
                 Case 6
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281124), ResourceReader.ReadInt32(281128)))
                 Case 7
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281132), ResourceReader.ReadInt32(281136)))
                 Case 8
-                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtTitle)))
+                    TextSetter.Invoke(lblTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail._headerBillOneTextBox)))
                     Holder0452.Invoke(lblTitle, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(281140), ResourceReader.ReadInt32(281144)))
             End Select
         End If
@@ -264,8 +264,8 @@ Partial Public Class arReceiptTaxA5
         ProtectedSelfHolder040.Invoke(txtReceiptNo, SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtReceiptNo)))
         ProtectedSelfHolder040.Invoke(txtCustomerName, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtCustomerName))))
         ProtectedSelfHolder040.Invoke(txtCustomerCode, DayHolder.Call("", SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtCustomerCode))))
-        ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(invoiceForm.txtMobile)))
-        customerCity = SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtCity))
+        ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(invoiceForm._telephoneTextBox)))
+        customerCity = SelfHolder042.Call(Holder045.Invoke(invoiceForm._customerAmphurTextBox))
         customerPin = SelfHolder042.Call(Holder045.Invoke(invoiceForm.txtPinCode))
         ' The short or long label prefixes are added to city and pin only when the value
         ' passes the empty-string comparison. Otherwise the raw value is used.
@@ -290,7 +290,7 @@ Partial Public Class arReceiptTaxA5
         ' The receipt date goes through more conversions than the cheque date at 231, and each
         ' date uses its own stored format argument.
         ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(invoiceForm.dtpReceiptDate)))), ResourceReader.ReadInt32(281668))))
-        ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(invoiceForm.dtpChequeDate), ResourceReader.ReadInt32(281672))))
+        ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(invoiceForm._datePaidPicker), ResourceReader.ReadInt32(281672))))
         check = If(SlotHolder106.Call(Holder045.Invoke(invoiceForm.txtNarration), "", ResourceReader.ReadInt32(281676) <> 0) = ResourceReader.ReadInt32(281680), 1, 0) = ResourceReader.ReadInt32(281684)
         If check Then
             ' This toggles the panel on the invoice screen itself, not a control in the

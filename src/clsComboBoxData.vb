@@ -6,6 +6,11 @@ Imports Support
 ''' </summary>
 Public Class clsComboBoxData
 
+    ''' <summary>PopulateComboBox under the name the cash window calls it by.</summary>
+    Public Sub FillComboBox(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing)
+        PopulateComboBox(cmbCtrl, strTable, strFieldName, strFieldPK)
+    End Sub
+
     Public Sub PopulateComboBox(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing)
         Dim myDatatable As DataTable
         Dim sql As String
@@ -101,6 +106,18 @@ Public Class clsComboBoxData
 
     End Function
 
+    ''' <summary>
+    ''' PopulateComboBox (a table, its field and key) and UpdateComboBox (a query and its field) under
+    ''' the name the product window calls both by.
+    ''' </summary>
+    Public Sub FillCmbMaster(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, ByVal strFieldPK As String)
+        PopulateComboBox(cmbCtrl, strTable, strFieldName, strFieldPK)
+    End Sub
+
+    Public Sub FillCmbMaster(ByRef cmbCtrl As ComboBox, ByVal sql As String, ByVal strFieldName As String)
+        UpdateComboBox(cmbCtrl, sql, strFieldName)
+    End Sub
+
     Sub UpdateComboBox(ByRef cmbCtrl As ComboBox, ByVal sql As String, ByVal strFieldName As String)
         If DatabaseModule.Connection.State = ConnectionState.Closed Then
             DatabaseModule.Connection.Open()
@@ -115,6 +132,23 @@ Public Class clsComboBoxData
 
         DatabaseModule.Adapter.Dispose()
         DatabaseModule.DataSet.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Binds the combo box to the rows the query gives, showing strFieldName and keeping strFieldPK.
+    ''' </summary>
+    Sub ComboBoxBind(ByRef cmbCtrl As ComboBox, ByVal sql As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing)
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then
+            DatabaseModule.Connection.Open()
+        End If
+        DatabaseModule.Command = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
+        DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
+        Dim myDatatable As New DataTable
+        myDatatable.Load(DatabaseModule.Reader)
+        DatabaseModule.Reader.Close()
+        cmbCtrl.ValueMember = strFieldPK
+        cmbCtrl.DisplayMember = strFieldName
+        cmbCtrl.DataSource = myDatatable
     End Sub
 
 End Class

@@ -6,6 +6,14 @@ Imports Support
 ''' DatabaseModule.Command or Adapter, so one taken from there earlier is no longer current.
 ''' </summary>
 Public Class clsDataBase
+    ''' <summary>DataSetBound under the name the cash list's bill browse calls it by.</summary>
+    Public Function SearchByDateBill_WithOBJ(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
+        Return DataSetBound(Sql, strTable, DGV)
+    End Function
+    ''' <summary>DataSetBound under the name the product window calls it by.</summary>
+    Public Function FillGrid(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
+        Return DataSetBound(Sql, strTable, DGV)
+    End Function
     Public Function DataSetBound(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
 
         Try
@@ -97,6 +105,14 @@ Public Class clsDataBase
         Else
             Return CLng(DatabaseModule.Command.ExecuteScalar + 1)
         End If
+    End Function
+    ''' <summary>RecordCount under the names the received list and the customer window call it by.</summary>
+
+    Public Function GetRowCount(ByVal Sql As String) As Long
+        Return RecordCount(Sql)
+    End Function
+    Public Function RunCount(ByVal Sql As String) As Long
+        Return RecordCount(Sql)
     End Function
     Public Function RecordCount(ByVal Sql As String) As Long
         Try
@@ -262,5 +278,19 @@ Public Class clsDataBase
         DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
         ' No row gives False; any nonzero value gives True.
         Return CBool(DatabaseModule.Command.ExecuteScalar)
+    End Function
+    ''' <summary>
+    ''' The first column of the first row that the query gives (Nothing when it gives no row).
+    ''' </summary>
+    Public Function ExecuteScalarSQL(ByVal Sql As String) As Object
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        Return DatabaseModule.Command.ExecuteScalar
+    End Function
+    ''' <summary>
+    ''' Runs the named stored procedure with its argument list; True when no exception was raised.
+    ''' </summary>
+    Public Function SetData(ByVal strProcedure As String, ByVal strParams As String) As Boolean
+        Return DoSQL("EXEC " & strProcedure & " " & strParams)
     End Function
 End Class

@@ -73,15 +73,15 @@ Partial Public Class frmCashToInvoice
         txtSearch.Text = ""
         txtSearch.Focus()
 
-        lblCount.Text = StringTable2.GetString(29531) & CStr(c) & StringTable2.GetString(29550)
+        lblRecordCount.Text = StringTable2.GetString(29531) & CStr(c) & StringTable2.GetString(29550)
 
         Return _cashInvoiceTable
     End Function
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles btnExit.Click
         Me.Dispose()
     End Sub
 
-    Private Sub OnFormClosed(sender As Object, e As EventArgs)
+    Private Sub OnFormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
     End Sub
 End Class

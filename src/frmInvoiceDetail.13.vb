@@ -5,15 +5,15 @@ Partial Public Class frmInvoiceDetail
 
 #Region "Form Events"
 
-    Private Sub InvoiceDetailFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub InvoiceDetailFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         SlotHolder062.Execute(Me)
         XericHolder.Invoke(Me)
     End Sub
-    Private Sub InvoiceDetailKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub InvoiceDetailKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Any open frmProduct instance counts, whatever opened it.
         Dim frmProductOpened = (From form In ReminderQueue.Invoke().OfType(Of frmProduct)()).Any
         If frmProductOpened Then
-            FormCloser.Execute(ReportContext.ActiveDocument.ProductForm)
+            FormCloser.Execute(ReportContext.ActiveDocument.frmProduct)
         End If
         ' The code box is emptied only when the save succeeds. Otherwise the picker opens so a
         ' product can be chosen instead.
@@ -26,7 +26,7 @@ Partial Public Class frmInvoiceDetail
                 DatabaseModule.UserName = ""
                 AppFlags.LookupMode = ResourceReader.ReadInt32(68352) <> 0
                 AppFlags.SelectMode = ResourceReader.ReadInt32(68356) <> 0
-                MeterHolder.Execute(ReportContext.ActiveDocument.ProductForm)
+                MeterHolder.Execute(ReportContext.ActiveDocument.frmProduct)
                 If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(68360) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(68364) <> 0) = ResourceReader.ReadInt32(68368), 1, 0) = ResourceReader.ReadInt32(68372) Then
                     SaveInvoiceDetail(DatabaseModule.UserName)
                 End If
@@ -39,10 +39,10 @@ Partial Public Class frmInvoiceDetail
         ' This runs after every key, whether or not a save was attempted.
         Holder043.Execute(txtProductCode)
     End Sub
-    Private Sub InvoiceDetailKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub InvoiceDetailKeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         Dim frmProductOpened = (From form In ReminderQueue.Invoke().OfType(Of frmProduct)()).Any
         If frmProductOpened Then
-            FormCloser.Execute(ReportContext.ActiveDocument.ProductListForm)
+            FormCloser.Execute(ReportContext.ActiveDocument.frmProduct)
         End If
         ' The work is in the Else branch. It runs only when this condition is false, and the Then
         ' branch is left empty.
@@ -63,7 +63,7 @@ Partial Public Class frmInvoiceDetail
                     DatabaseModule.UserName = ""
                     AppFlags.LookupMode = ResourceReader.ReadInt32(68440) <> 0
                     AppFlags.SelectMode = ResourceReader.ReadInt32(68444) <> 0
-                    MeterHolder.Execute(ReportContext.ActiveDocument.ProductForm)
+                    MeterHolder.Execute(ReportContext.ActiveDocument.frmProduct)
                     If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(68448) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(68452) <> 0) = ResourceReader.ReadInt32(68456), 1, 0) = ResourceReader.ReadInt32(68460) Then
                         SaveInvoiceDetail(DatabaseModule.UserName)
                     End If
@@ -78,7 +78,7 @@ Partial Public Class frmInvoiceDetail
 
 #Region "Product Detail section : Operation methods"
 
-    Private Sub ProductLookupClick(sender As Object, e As EventArgs)
+    Private Sub ProductLookupClick(sender As Object, e As EventArgs) Handles _searchProductButton.Click
         ' UserName starts empty, so only a value set while the picker is open can be saved.
         DatabaseModule.UserName = ""
         AppFlags.LookupMode = ResourceReader.ReadInt32(68320) <> 0
@@ -93,9 +93,9 @@ Partial Public Class frmInvoiceDetail
         DatabaseModule.UserName = ""
         Holder043.Execute(txtProductCode)
     End Sub
-    Private Sub SpareButtonClick(sender As Object, e As EventArgs)
+    Private Sub SpareButtonClick(sender As Object, e As EventArgs) Handles btnDelete.Click
     End Sub
-    Private Sub ClearFormClick(sender As Object, e As EventArgs)
+    Private Sub ClearFormClick(sender As Object, e As EventArgs) Handles btnNew.Click
         StringDateHelpers.ClearInputLanguages()
     End Sub
 

@@ -1,10 +1,8 @@
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TxtSignMoney As System.Windows.Forms.TextBox
-    Friend WithEvents TxtCalDate As System.Windows.Forms.TextBox
 
-    Private Sub HandleKeyDown2(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDown2(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Each case is an offset from a base key code read from the constant table, so changing
         ' that base moves every binding together. Offsets 1, 3, 6 and any others match no case and
         ' do nothing.
@@ -17,7 +15,7 @@ Partial Class frmInvoiceDetail
                 ' The key event args are passed on in place of click args.
                 OnPrintInvoiceClick(sender, e)
             Case 5
-                SaveInvoiceClick(sender, e)
+                HandleSaveClick(sender, e)
             Case 7
                 Me.Close()
         End Select

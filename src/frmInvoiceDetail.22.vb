@@ -35,7 +35,7 @@ Partial Public Class frmInvoiceDetail
         SalesHolder.Invoke(_cmbCustomer, holderSize)
         LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _cmbCustomer)
         MarginSettingHolder.Invoke(toolHolder, ResourceReader.ReadInt32(72696))
-        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(arvInvoice)), ResourceReader.ReadInt32(72700), toolHolder)
+        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(_viewerOne)), ResourceReader.ReadInt32(72700), toolHolder)
     End Sub
 
     ''' <summary>
@@ -57,14 +57,14 @@ Partial Public Class frmInvoiceDetail
         SalesHolder.Invoke(_modeComboBox, holderSize)
         LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _modeComboBox)
         MarginSettingHolder.Invoke(toolHolder, ResourceReader.ReadInt32(72728))
-        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(arvInvoice)), ResourceReader.ReadInt32(72732), toolHolder)
+        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(_viewerOne)), ResourceReader.ReadInt32(72732), toolHolder)
     End Sub
 
     ''' <summary>
     ''' Recomputes which fields are enabled from the current invoice type and payment type. It can
     ''' run repeatedly without harm.
     ''' </summary>
-    Private Sub RefreshComboBoxStates(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshComboBoxStates(ByVal sender As Object, ByVal e As EventArgs) Handles cmbInvoiceType.SelectedIndexChanged
         ' When this holds, the status combo is set from the invoice type. Otherwise it is set from
         ' a value derived from its own current selection.
         Dim matches As Boolean = SlotHolder078.Execute(PloverHolder.Invoke(cmbInvoiceType), CObj(ReceiptHolder.Invoke(cmbInvoiceType)), ResourceReader.ReadInt32(72736) <> 0)
@@ -78,16 +78,16 @@ Partial Public Class frmInvoiceDetail
         ' reordering the invoice types changes which types fall into 0, 1, 2 and 5.
         Select Case ReceiptHolder.Invoke(cmbInvoiceType) - ResourceReader.ReadInt32(72740)
             Case 0, 1, 2, 5
-                Holder029.Invoke(dtpPaymentDate, ResourceReader.ReadInt32(72744) <> 0)
+                Holder029.Invoke(_datePaidPicker, ResourceReader.ReadInt32(72744) <> 0)
                 Holder029.Invoke(cmbInvoiceStatus, ResourceReader.ReadInt32(72748) <> 0)
             Case Else
-                Holder029.Invoke(dtpPaymentDate, ResourceReader.ReadInt32(72752) <> 0)
+                Holder029.Invoke(_datePaidPicker, ResourceReader.ReadInt32(72752) <> 0)
                 Holder029.Invoke(cmbInvoiceStatus, ResourceReader.ReadInt32(72756) <> 0)
         End Select
 
         ' Each comparison is turned into 1 or 0 before it is matched against a stored value. And,
         ' unlike AndAlso, evaluates both sides every time.
-        matches = (If(ReceiptHolder.Invoke(cmbPaymentType) > ResourceReader.ReadInt32(72760), 1, 0) = ResourceReader.ReadInt32(72764)) And (If(ReceiptHolder.Invoke(cmbInvoiceType) < ResourceReader.ReadInt32(72768), 1, 0) = ResourceReader.ReadInt32(72772))
+        matches = (If(ReceiptHolder.Invoke(_paymentTypeComboBox) > ResourceReader.ReadInt32(72760), 1, 0) = ResourceReader.ReadInt32(72764)) And (If(ReceiptHolder.Invoke(cmbInvoiceType) < ResourceReader.ReadInt32(72768), 1, 0) = ResourceReader.ReadInt32(72772))
         If matches Then
             Holder029.Invoke(_cmbCustomer, ResourceReader.ReadInt32(72776) <> 0)
             Holder029.Invoke(_modeComboBox, ResourceReader.ReadInt32(72780) <> 0)
@@ -97,16 +97,16 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleFormActivated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleFormActivated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
     End Sub
 
-    Private Sub HandleFormDeactivated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleFormDeactivated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Deactivate
     End Sub
 
-    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles _saveButton.Click
         DatabaseModule.Caption = StringTable2.GetString(24949)
         ' The party list is reloaded only if the reader is still open after the confirm form.
-        MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmForm)
+        MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
         If DatabaseModule.IsReaderOpen Then
             Dim filter As String
             ' In this branch the combo box text is cleared before the reload, and a filter built
@@ -122,7 +122,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandlePrimaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandlePrimaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _customerIdTextBox.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72796) Then
             ' Every key handler that matches its key calls SlotHolder130 with the same string id.
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(72800) <> 0)
@@ -134,21 +134,21 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandlePrimaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandlePrimaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _customerIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72804) Then
             StockTracker2.Invoke(e, ResourceReader.ReadInt32(72808) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub HandlePrimaryEscapeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandlePrimaryEscapeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _customerTaxIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72812) Then
             SwiftHolder.Invoke(e, ResourceReader.ReadInt32(72816) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub HandleSecondaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleSecondaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _invoiceIdTextBox.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72820) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(72824) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -157,17 +157,17 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub HandleSecondaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleSecondaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _invoiceIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72828) Then
             StockTracker2.Invoke(e, ResourceReader.ReadInt32(72832) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub HandleTextKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleTextKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _bankRefTextBox.KeyPress
     End Sub
 
-    Private Sub HandleNavigationKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleNavigationKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _bankRefTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72836) Then
             StockTracker2.Invoke(e, ResourceReader.ReadInt32(72840) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))

@@ -7,10 +7,10 @@ Partial Public Class frmInvoiceDetail
     ''' Sets control states from the payment method and the remaining amount in three passes. The
     ''' order of the passes decides which write to a shared control wins.
     ''' </summary>
-    Private Sub UpdateInvoiceControls(sender As Object, e As EventArgs)
+    Private Sub UpdateInvoiceControls(sender As Object, e As EventArgs) Handles _payMethodComboBox.SelectedIndexChanged
         ' Or does not short-circuit, so the payment method is read twice. txtCheckDetails is set
         ' only here, and no later pass changes it.
-        Dim condition As Boolean = ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72848) Or ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72852)
+        Dim condition As Boolean = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72848) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72852)
         If condition Then
             Holder029.Apply(txtCheckDetails, ResourceReader.ReadInt32(72856) <> 0)
         Else
@@ -19,7 +19,7 @@ Partial Public Class frmInvoiceDetail
 
         ' Each comparison becomes 1 or 0 before it is matched. And evaluates both sides, so
         ' txtRemainPayment is read even when the first test already fails.
-        condition = If(ReceiptHolder.Apply(cbPaymentMethod) > ResourceReader.ReadInt32(72864), 1, 0) = ResourceReader.ReadInt32(72868) And If(ReceiptHolder.Apply(txtRemainPayment) < ResourceReader.ReadInt32(72872), 1, 0) = ResourceReader.ReadInt32(72876)
+        condition = If(ReceiptHolder.Apply(_payMethodComboBox) > ResourceReader.ReadInt32(72864), 1, 0) = ResourceReader.ReadInt32(72868) And If(ReceiptHolder.Apply(txtRemainPayment) < ResourceReader.ReadInt32(72872), 1, 0) = ResourceReader.ReadInt32(72876)
         If condition Then
             Holder029.Apply(_cmbCustomer, ResourceReader.ReadInt32(72880) <> 0)
             Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72884) <> 0)
@@ -33,19 +33,19 @@ Partial Public Class frmInvoiceDetail
         ' This pass runs after the one above. When the payment method matches any value tested
         ' here or below, these writes to _reportButton and _modeComboBox replace the ones just
         ' made. Otherwise the earlier writes stand.
-        condition = ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72904) Or ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72908)
+        condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72904) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72908)
         If condition Then
             Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72912) <> 0)
             ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72916) <> 0)
             Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72920) <> 0)
         Else
-            condition = ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72924) Or ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72928)
+            condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72924) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72928)
             If condition Then
                 Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72932) <> 0)
                 ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72936) <> 0)
                 Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72940) <> 0)
             Else
-                condition = ReceiptHolder.Apply(cbPaymentMethod) = ResourceReader.ReadInt32(72944)
+                condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72944)
                 If condition Then
                     Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72948) <> 0)
                     ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72952) <> 0)
@@ -59,7 +59,7 @@ Partial Public Class frmInvoiceDetail
     ''' The other key-press validators below share this body and differ only in the compared value.
     ''' The character is converted twice, once for the match and once for the fallback.
     ''' </summary>
-    Private Sub ValidateNumericKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateNumericKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFirstAmount.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(72960) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(72964) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -68,11 +68,11 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub OnNoAction(sender As Object, e As EventArgs)
+    Private Sub OnNoAction(sender As Object, e As EventArgs) Handles _paymentTypeComboBox.SelectedIndexChanged
 
     End Sub
 
-    Private Sub OnPrimaryTextValidated(sender As Object, e As EventArgs)
+    Private Sub OnPrimaryTextValidated(sender As Object, e As EventArgs) Handles txtFirstAmount.Validated
         ' Or evaluates both checks even when the first one matches. Either match resets the field
         ' to the same fixed text the second amount uses.
         If SlotHolder106.Execute(Holder045.Apply(txtFirstAmount), "", ResourceReader.ReadInt32(72968) <> 0) = ResourceReader.ReadInt32(72972) Or EmptyStringCheck.Execute(Holder045.Apply(txtFirstAmount)) = ResourceReader.ReadInt32(72976) Then
@@ -83,7 +83,7 @@ Partial Public Class frmInvoiceDetail
         RecalculateTotals()
     End Sub
 
-    Private Sub OnSecondaryTextValidated(sender As Object, e As EventArgs)
+    Private Sub OnSecondaryTextValidated(sender As Object, e As EventArgs) Handles txtSecondAmount.Validated
         ' Mirrors the first amount's rule, so both fields fall back to the same text before the
         ' totals are recalculated.
         If SlotHolder106.Execute(Holder045.Apply(txtSecondAmount), "", ResourceReader.ReadInt32(72980) <> 0) = ResourceReader.ReadInt32(72984) Or EmptyStringCheck.Execute(Holder045.Apply(txtSecondAmount)) = ResourceReader.ReadInt32(72988) Then
@@ -92,43 +92,43 @@ Partial Public Class frmInvoiceDetail
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged(sender As Object, e As EventArgs)
+    Private Sub OnAmountChanged(sender As Object, e As EventArgs) Handles chkShowColumns.CheckedChanged
         If BatchHolder2.Apply(chkShowColumns) Then
             ' Both branches look up the same two columns by name and differ only in the value they
             ' set.
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(dgvItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(72992) <> 0)
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(dgvItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(72996) <> 0)
+            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(72992) <> 0)
+            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(72996) <> 0)
         Else
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(dgvItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(73000) <> 0)
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(dgvItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(73004) <> 0)
+            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(73000) <> 0)
+            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(73004) <> 0)
         End If
         ' Totals are recalculated after the column change in either branch.
         RecalculateTotals()
     End Sub
 
-    Private Sub ConfigureAutoComplete(sender As Object, e As EventArgs)
+    Private Sub ConfigureAutoComplete(sender As Object, e As EventArgs) Handles chkSearchMode.CheckedChanged
         ' Paired with the call at the end of the method, so both branches run between the two.
-        Holder114.Apply(txtSearch)
+        Holder114.Apply(_searchTextBox)
         If BoolConverter.Apply(chkSearchMode) Then
             ' CType to an enum accepts any integer without checking it against the defined
             ' members.
-            InstanceHolder059.Apply(txtSearch, CType(ResourceReader.ReadInt32(73008), AutoCompleteMode))
-            QuoteHolder2.Apply(txtSearch, CType(ResourceReader.ReadInt32(73012), AutoCompleteSource))
-            ' Each branch builds a new collection and fills it before passing it to txtSearch.
+            InstanceHolder059.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73008), AutoCompleteMode))
+            QuoteHolder2.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73012), AutoCompleteSource))
+            ' Each branch builds a new collection and fills it before passing it to _searchTextBox.
             Dim items As AutoCompleteStringCollection = SelfHolder126.Execute()
             LoadAutoCompleteItems(items)
-            InstanceHolder124.Apply(txtSearch, items)
+            InstanceHolder124.Apply(_searchTextBox, items)
         Else
-            InstanceHolder059.Apply(txtSearch, CType(ResourceReader.ReadInt32(73016), AutoCompleteMode))
-            QuoteHolder2.Apply(txtSearch, CType(ResourceReader.ReadInt32(73020), AutoCompleteSource))
+            InstanceHolder059.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73016), AutoCompleteMode))
+            QuoteHolder2.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73020), AutoCompleteSource))
             Dim otherItems As AutoCompleteStringCollection = SelfHolder126.Execute()
             LoadAutoCompleteItems(otherItems)
-            InstanceHolder124.Apply(txtSearch, otherItems)
+            InstanceHolder124.Apply(_searchTextBox, otherItems)
         End If
-        Holder043.Apply(txtSearch)
+        Holder043.Apply(_searchTextBox)
     End Sub
 
-    Private Sub OnPrimaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnPrimaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtFirstAmount.KeyDown
         ' The key is compared as an integer. Every key-down handler here has this shape and shows
         ' the same message string as the key-press validators.
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73024) Then
@@ -137,42 +137,42 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub OnSecondaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnSecondaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtSecondAmount.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73032) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73036) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnTertiaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnTertiaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtTermDays.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73040) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73044) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnQuaternaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnQuaternaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtRoundOff.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73048) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73052) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnQuinaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnQuinaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtCreditLimit.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73056) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73060) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub OnSenaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnSenaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtCreditTerm.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73064) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73068) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
-    Private Sub ValidateDecimalKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateDecimalKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSecondAmount.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73072) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73076) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -181,7 +181,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub ValidateIntegerKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateIntegerKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTermDays.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73080) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73084) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -190,7 +190,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub ValidateSignedKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ValidateSignedKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRoundOff.KeyPress
         If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73088) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73092) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
@@ -199,7 +199,7 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub OnSeptenaryKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnSeptenaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtFreight.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73096) Then
             SwiftHolder.Apply(e, ResourceReader.ReadInt32(73100) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))

@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub FilterAmountKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterAmountKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtInsurance.KeyPress
         ' Enter arrives in KeyPress as character code 13, which equals Keys.Enter. Marking it
         ' handled keeps the carriage return out of the box, and TAB then moves focus in tab order.
         If Asc(e.KeyChar) = Keys.Enter Then
@@ -14,19 +14,19 @@ Partial Public Class frmInvoiceDetail
             e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
         End If
     End Sub
-    Private Sub PrintInvoiceClicked(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PrintInvoiceClicked(ByVal sender As Object, ByVal e As EventArgs) Handles _previewButton.Click
 
         ' VB's Or does not short-circuit, so all three checks run even when the text is empty.
         ' CheckAddProjectItem then receives "", and Val("") gives 0.
-        Dim result As Boolean = txtInvoiceNo.Text = "" Or GlobalHelper.CheckAddProjectItem(txtInvoiceNo.Text) Or Val(txtInvoiceNo.Text) = ResourceReader.ReadInt32(73120)
+        Dim result As Boolean = _invoiceIdTextBox.Text = "" Or GlobalHelper.CheckAddProjectItem(_invoiceIdTextBox.Text) Or Val(_invoiceIdTextBox.Text) = ResourceReader.ReadInt32(73120)
 
         If result Then
 
             Dim dialog As DialogResult = MessageBox.Show("Save changes to this record?", "Confirm", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             ' Focus only succeeds on a visible control, so the detail tab is selected before
             ' focusing the customer box.
-            tcInvoice.SelectedTab = tpDetail
-            Dim focused As Boolean = txtCustomer.Focus()
+            _invoiceTabs.SelectedTab = _dataTabItem
+            Dim focused As Boolean = _customerNameTextBox.Focus()
 
         Else
 
@@ -40,9 +40,9 @@ Partial Public Class frmInvoiceDetail
                     ' If any of these steps throws, the current tab stays as it was.
                     Dim TotalPage As New arCoverPage()
                     TotalPage.Run()
-                    ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73144)
-                    ARViewer1.Document = TotalPage.Document
-                    tcInvoice.SelectedTab = tpPreview
+                    _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73144)
+                    _viewerOne.Document = TotalPage.Document
+                    _invoiceTabs.SelectedTab = _printTabItem
 
                 Catch ex As Exception
                     ' This compares two Booleans. The result is true when the message prefix
@@ -75,40 +75,40 @@ Partial Public Class frmInvoiceDetail
         combo.Size = comboSize
         avobe.Control.Controls.Add(pnInvNo)
         avobe.Id = ResourceReader.ReadInt32(73196)
-        ARViewer1.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73200), avobe)
-        ARViewer1.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73204), New DataDynamics.ActiveReports.Toolbar.Separator())
+        _viewerOne.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73200), avobe)
+        _viewerOne.Toolbar.Tools.Insert(ResourceReader.ReadInt32(73204), New DataDynamics.ActiveReports.Toolbar.Separator())
     End Sub
-    Private Sub FilterQuantityKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterQuantityKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtOtherDeduction.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub FilterPriceKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterPriceKeyPress2(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtWithholdingAmount.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub FilterDiscountKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterDiscountKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtStampDuty.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub PreviewCoverPage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PreviewCoverPage(ByVal sender As Object, ByVal e As EventArgs) Handles _coverTabItem.Click
         AppFlags.IsCurrency = ResourceReader.ReadInt32(73208)
         Dim TotalPage As New arCoverPage()
         TotalPage.Run()
-        ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73212)
-        ARViewer1.Document = TotalPage.Document
+        _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73212)
+        _viewerOne.Document = TotalPage.Document
     End Sub
-    Private Sub PrintCoverPage(sender As Object, e As EventArgs)
+    Private Sub PrintCoverPage(sender As Object, e As EventArgs) Handles _printCoverPageButton.Click
         AppFlags.IsCurrency = ResourceReader.ReadInt32(73216)
         Dim TotalPage As New arCoverPage()
         TotalPage.Run()
-        ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73220)
-        ARViewer1.Document = TotalPage.Document
+        _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73220)
+        _viewerOne.Document = TotalPage.Document
     End Sub
 
     Private Sub OnCoverTypeChanged(sender As Object, e As EventArgs)
@@ -121,24 +121,24 @@ Partial Public Class frmInvoiceDetail
                 AppFlags.IsCurrency = ResourceReader.ReadInt32(73224)
                 Dim TotalPage As New arCoverPage()
                 TotalPage.Run()
-                ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73228)
-                ARViewer1.Document = TotalPage.Document
+                _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73228)
+                _viewerOne.Document = TotalPage.Document
             Case 1
                 AppFlags.IsCurrency = ResourceReader.ReadInt32(73232)
                 Dim TotalPage As New arCoverPage()
                 TotalPage.Run()
-                ARViewer1.ReportViewer.Zoom = ResourceReader.ReadSingle(73236)
-                ARViewer1.Document = TotalPage.Document
+                _viewerOne.ReportViewer.Zoom = ResourceReader.ReadSingle(73236)
+                _viewerOne.Document = TotalPage.Document
         End Select
     End Sub
 
-    Private Sub FilterTaxKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterTaxKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtSecondTax.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub FilterRateKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterRateKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles _vatRateTextBox.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
@@ -146,13 +146,13 @@ Partial Public Class frmInvoiceDetail
             e.Handled = StringDateHelpers.IsSignedDigitCode(Asc(e.KeyChar))
         End If
     End Sub
-    Private Sub FilterCodeKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterCodeKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCode.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = Not e.Handled
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub MoveNextOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub MoveNextOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _dateInvoicePicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' In KeyDown, suppressing the key also cancels the KeyPress that would follow, so no
             ' character reaches the control.
@@ -164,27 +164,27 @@ Partial Public Class frmInvoiceDetail
     ''' This copies one way only: chkTarget follows chkSource each time this runs, and changing
     ''' chkTarget directly is not reflected back.
     ''' </summary>
-    Private Sub SyncCheckedState(sender As Object, e As System.EventArgs)
+    Private Sub SyncCheckedState(sender As Object, e As System.EventArgs) Handles chkSource.CheckedChanged
         If chkSource.Checked Then
             chkTarget.Checked = True
         Else
             chkTarget.Checked = False
         End If
     End Sub
-    Private Sub ConfirmOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _dateDuePicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = Not e.SuppressKeyPress
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub CancelOnEnterKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CancelOnEnterKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles _datePaidPicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = Not e.SuppressKeyPress
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub CaptureDialogResult(sender As Object, e As System.EventArgs)
+    Private Sub CaptureDialogResult(sender As Object, e As System.EventArgs) Handles _paperFormButton.Click
         ' ShowDialog blocks until the preview dialog closes.
-        Dim result As DialogResult = ReportContext.ActiveDocument.PreviewDialog.ShowDialog()
+        Dim result As DialogResult = ReportContext.ActiveDocument.Instance.ShowDialog()
     End Sub
 End Class

@@ -14,7 +14,7 @@ Partial Public Class frmInvoiceDetail
     ''' touch the same controls in the same order, so a control added to one branch must be added to
     ''' the other too. Otherwise it keeps whatever state it had before.
     ''' </summary>
-    Private Sub chkInvoiceHideTotal_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkInvoiceHideTotal_CheckedChanged(sender As Object, e As EventArgs) Handles chkInvoiceHideTotal.CheckedChanged
 
         If Support.BoolConverter.Invoke(chkInvoiceHideTotal) Then
             ' Each amount is read, converted to a number and written back in this state's format.
@@ -48,7 +48,7 @@ Partial Public Class frmInvoiceDetail
             Support.EditableFlagSetter.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73400) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73404) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73408) <> 0)
-            Dim dgv As DataGridViewX = dgvProductDetail
+            Dim dgv As DataGridViewX = _dataGridView
             ' The three product-grid columns are looked up by name. These keys must match the
             ' grid's column names in both branches.
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73412) <> 0)
@@ -83,7 +83,7 @@ Partial Public Class frmInvoiceDetail
             Support.EditableFlagSetter.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73468) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73472) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73476) <> 0)
-            Dim dgv As DataGridViewX = dgvProductDetail
+            Dim dgv As DataGridViewX = _dataGridView
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73480) <> 0)
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73484) <> 0)
             Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73488) <> 0)
@@ -98,7 +98,7 @@ Partial Public Class frmInvoiceDetail
     ''' When the field is left empty or its text fails the second check, it gets a default value.
     ''' The field is then always reformatted, so it never keeps raw typed text after focus leaves.
     ''' </summary>
-    Private Sub txtClass4_Leave(sender As Object, e As EventArgs)
+    Private Sub txtClass4_Leave(sender As Object, e As EventArgs) Handles txtClass4.Leave
 
         ' The default is written first so the conversion on the next line works on it instead of
         ' on the empty or rejected text. VB's Or evaluates both checks every time.
@@ -113,7 +113,7 @@ Partial Public Class frmInvoiceDetail
     ''' This follows the same rule as txtClass4_Leave: a default on empty or rejected text, then a
     ''' reformat.
     ''' </summary>
-    Private Sub txtClass1_Leave(sender As Object, e As EventArgs)
+    Private Sub txtClass1_Leave(sender As Object, e As EventArgs) Handles txtClass1.Leave
 
         If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass1), "", Support.ResourceReader.ReadInt32(73504) <> 0) = Support.ResourceReader.ReadInt32(73508) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtClass1)) = Support.ResourceReader.ReadInt32(73512) Then Support.SlotHolder075.Invoke(txtClass1, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtClass1, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass1)), Support.StringTable2.GetString(10638)))
@@ -124,7 +124,7 @@ Partial Public Class frmInvoiceDetail
     ''' This follows the same rule as txtClass4_Leave: a default on empty or rejected text, then a
     ''' reformat.
     ''' </summary>
-    Private Sub txtClass2_Leave(sender As Object, e As EventArgs)
+    Private Sub txtClass2_Leave(sender As Object, e As EventArgs) Handles txtClass2.Leave
 
         If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass2), "", Support.ResourceReader.ReadInt32(73516) <> 0) = Support.ResourceReader.ReadInt32(73520) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtClass2)) = Support.ResourceReader.ReadInt32(73524) Then Support.SlotHolder075.Invoke(txtClass2, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtClass2, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass2)), Support.StringTable2.GetString(10638)))

@@ -1,22 +1,22 @@
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub ReplaceEmptyWithDefault(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReplaceEmptyWithDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDiscountT.Leave
         ' The string-table text is both the fallback and the format pattern, so it must itself
         ' parse as a number, or CDbl below throws.
         If txtDiscountT.Text = "" Or IsNumeric(txtDiscountT.Text) = False Then txtDiscountT.Text = Support.StringTable2.GetString(10638)
         txtDiscountT.Text = Format(CDbl(txtDiscountT.Text), Support.StringTable2.GetString(10638))
     End Sub
 
-    Private Sub ReplaceEmptyDiscountWithDefault(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReplaceEmptyDiscountWithDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDiscountU.Leave
         If txtDiscountU.Text = "" Or IsNumeric(txtDiscountU.Text) = False Then txtDiscountU.Text = Support.StringTable2.GetString(10638)
         txtDiscountU.Text = Format(CDbl(txtDiscountU.Text), Support.StringTable2.GetString(10638))
     End Sub
 
-    Private Sub MoveSelectedRowUp(ByVal sender As Object, ByVal e As System.EventArgs)
-        If grdBrowsePrd.RowCount = 0 Then Exit Sub
+    Private Sub MoveSelectedRowUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles _btnMoveUp.Click
+        If _dataGridView.RowCount = 0 Then Exit Sub
         Try
-            With grdBrowsePrd
+            With _dataGridView
                 Dim RowIndex As Integer = .SelectedCells(0).OwningRow.Index
                 If RowIndex = 0 Then Exit Sub
                 Dim CellIndex As Integer = .SelectedCells(0).OwningColumn.Index
@@ -33,10 +33,10 @@ Partial Class frmInvoiceDetail
         End Try
     End Sub
 
-    Private Sub MoveSelectedRowDown(ByVal sender As Object, ByVal e As System.EventArgs)
-        If grdBrowsePrd.RowCount = 0 Then Exit Sub
+    Private Sub MoveSelectedRowDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles _btnMoveDown.Click
+        If _dataGridView.RowCount = 0 Then Exit Sub
         Try
-            With grdBrowsePrd
+            With _dataGridView
                 Dim RowIndex As Integer = .SelectedCells(0).OwningRow.Index
                 If RowIndex = .Rows.Count - 1 Then Exit Sub
                 Dim CellIndex As Integer = .SelectedCells(0).OwningColumn.Index
@@ -54,9 +54,9 @@ Partial Class frmInvoiceDetail
 
 #Region "Tab Control Form"
 
-    Private Sub OnInvoiceTabChanged(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs)
+    Private Sub OnInvoiceTabChanged(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs) Handles _invoiceTabs.SelectedTabChanged
         ' Any other tab index leaves both panels' visibility unchanged.
-        Select Case tbcInvoice.SelectedTabIndex
+        Select Case _invoiceTabs.SelectedTabIndex
             Case 0
                 pnlPayment.Visible = True : pnlFIscalStamp.Visible = True
             Case 1, 2

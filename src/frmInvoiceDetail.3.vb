@@ -4,7 +4,7 @@ Imports Support
 Partial Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Me.Font = New System.Drawing.Font(Font.FontFamily.Name, CSng(16 * 1), Font.Style, Font.Unit, Font.GdiCharSet)
         Me.KeyPreview = True
         Me.MaximizeBox = False
@@ -14,7 +14,7 @@ Partial Class frmInvoiceDetail
         Call InitializeInvoiceGrid()
         Call LoadInvoiceDetail3()
 
-        btnProduct.Visible = False
+        _searchProductButton.Visible = False
         tmrFocus.Enabled = True
         tmrSearch.Enabled = False
 
@@ -23,9 +23,9 @@ Partial Class frmInvoiceDetail
         Call LayoutSecondaryComboBox()
 
         Dim toolTip As ToolTip = New ToolTip()
-        toolTip.SetToolTip(btnSave, "")
-        toolTip.SetToolTip(btnPrint, "")
-        toolTip.SetToolTip(btnClose, "")
+        toolTip.SetToolTip(_saveButton, "")
+        toolTip.SetToolTip(_previewButton, "")
+        toolTip.SetToolTip(_closeButton, "")
 
         ' The flags pick the source grid: quotation export first, then cash filter, otherwise the
         ' invoice list. Each flag is reset once read, so a later open falls back to the invoice
@@ -37,14 +37,14 @@ Partial Class frmInvoiceDetail
                 If AppFlags.IsNewInvoice = True Then
                     btnNew.Enabled = False
                     btnNew.Visible = False
-                    btnProduct.Visible = True
+                    _searchProductButton.Visible = True
                     btnEdit.Visible = False
                     _cmbCustomer.BackColor = RecordStore.Defaults.DisabledBackColor
                 Else
                     With My.Forms.frmInvoiceMain
                         ' The id is column 0 of the focused row. An empty cell becomes "" through
                         ' CStr, and CLng then throws InvalidCastException.
-                        _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                        _invoiceId = CLng(CStr(.dgv.GetRowCellValue(.dgv.FocusedRowHandle, .dgv.Columns(0))))
                     End With
                     Me.Refresh()
                     btnNew.Enabled = True
@@ -52,7 +52,7 @@ Partial Class frmInvoiceDetail
                 End If
             Else
                 With My.Forms.frmInvoiceMain
-                    _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                    _invoiceId = CLng(CStr(.dgv.GetRowCellValue(.dgv.FocusedRowHandle, .dgv.Columns(0))))
                 End With
                 Me.Refresh()
                 btnNew.Enabled = True
@@ -61,19 +61,19 @@ Partial Class frmInvoiceDetail
         ElseIf DatabaseModule.IsExported Then
             _isAdding = False
             With My.Forms.frmQuotationToInvoice
-                _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                _invoiceId = CLng(CStr(.GridView9.GetRowCellValue(.GridView9.FocusedRowHandle, .GridView9.Columns(0))))
             End With
             btnNew.Enabled = False
             btnNew.Visible = False
             Me.Activate()
             DatabaseModule.IsExported = False
             btnEdit.Visible = False
-            dtpInvoiceDate.EditValue = dtpInvoiceDate.DateTime
-            dtpInvoiceDueDate.EditValue = dtpInvoiceDueDate.Text
+            _dateInvoicePicker.EditValue = _dateInvoicePicker.DateTime
+            _dateDuePicker.EditValue = _dateDuePicker.Text
         ElseIf DatabaseModule.IsFiltered Then
             _isAdding = False
             With My.Forms.frmCashToInvoice
-                _invoiceId = CLng(CStr(.GridView1.GetRowCellValue(.GridView1.FocusedRowHandle, .GridView1.Columns(0))))
+                _invoiceId = CLng(CStr(.SplitsView.GetRowCellValue(.SplitsView.FocusedRowHandle, .SplitsView.Columns(0))))
             End With
             btnNew.Enabled = False
             btnNew.Visible = False
@@ -87,13 +87,13 @@ Partial Class frmInvoiceDetail
         ' This is cleared after all the control changes above, so the form opens unmodified.
         AppFlags.IsModified = False
 
-        txtCashName.AutoCompleteMode = AutoCompleteMode.Suggest
-        txtCashName.AutoCompleteSource = AutoCompleteSource.CustomSource
+        _customerNameTextBox.AutoCompleteMode = AutoCompleteMode.Suggest
+        _customerNameTextBox.AutoCompleteSource = AutoCompleteSource.CustomSource
 
         Dim words As AutoCompleteStringCollection = New AutoCompleteStringCollection()
         ' chkCash is read once here, so its state at load picks the query.
         Call LoadAutoCompleteItems(words)
-        txtCashName.AutoCompleteCustomSource = words
+        _customerNameTextBox.AutoCompleteCustomSource = words
 
     End Sub
     Private Sub LoadAutoCompleteItems(ByVal items As AutoCompleteStringCollection)
@@ -107,12 +107,12 @@ Partial Class frmInvoiceDetail
         Try
 
             If chkCash.Checked = True Then
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New System.Data.OleDb.OleDbCommand("", DatabaseModule.Connection)
             Else
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New System.Data.OleDb.OleDbCommand("", DatabaseModule.Connection)
             End If
 
-            DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.Command)
+            DatabaseModule.Adapter = New System.Data.OleDb.OleDbDataAdapter(DatabaseModule.Command)
             DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
             DatabaseModule.Adapter.Dispose()
             DatabaseModule.Command.Dispose()

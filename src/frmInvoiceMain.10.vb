@@ -7,7 +7,7 @@ Imports Support
 Partial Public Class frmInvoiceMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub ConfirmAndBuildGroupSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConfirmAndBuildGroupSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
         Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmDialog)
         Dim groupItem, totalItem, extraItem As GridGroupSummaryItem
 
@@ -103,7 +103,7 @@ Partial Public Class frmInvoiceMain
         End If
     End Sub
 
-    Private Sub ExportPrintableToPdf(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportPrintableToPdf(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim SaveFD As SaveFileDialog
         Dim Rpt As PrintableComponentLink
         Dim PrintSys As PrintingSystem
@@ -139,7 +139,7 @@ Partial Public Class frmInvoiceMain
         End If
     End Sub
 
-    Private Sub InitializeInvoiceSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InitializeInvoiceSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchNumber.Click
         Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SummaryDialog)
 
         If If(DatabaseModule.IsInitialized, 1, 0) <> ResourceReader.ReadInt32(77952) Then

@@ -7,7 +7,7 @@ Imports Support
 Partial Public Class frmInvoiceMain
     Inherits Form
 
-    Private Sub barSendByFax_ItemClick(sender As Object, e As EventArgs)
+    Private Sub barSendByFax_ItemClick(sender As Object, e As EventArgs) Handles btnSend.Click
         AppFlags.FAXFLAG = ResourceReader.ReadInt32(78448) <> 0
         DatabaseModule.UserName = ""
         Dim result As DialogResult = ShowInvoicesReport(ReportContext.ActiveDocument.DocType)
@@ -83,7 +83,7 @@ Partial Public Class frmInvoiceMain
         ' The shared connection is opened only when its state matches the value read, so an
         ' already open connection is reused.
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(78504) Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
         copyCount = ResourceReader.ReadInt32(78508)
 

@@ -12,11 +12,11 @@ Partial Public Class frmInvoiceMain
     ''' Rebuilds the invoice grid only when the shared update flag was already set on entry, then
     ''' resets the shared state from the constant table.
     ''' </summary>
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If DatabaseModule.IsUpdating Then
             ' DatabaseModule.LongValue is read here, before the assignment below overwrites it, so
             ' the table is built from the value left by the earlier change.
-            GridBinder.Attach(InvoiceGrid, BuildInvoiceTable2(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
+            GridBinder.Attach(DataGridsm, BuildInvoiceTable2(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
             Call InitializeInvoiceGrid()
             SlotHolder023.Attach(Me)
         End If
@@ -26,12 +26,12 @@ Partial Public Class frmInvoiceMain
         DatabaseModule.IsUpdating = ConstantTable.ReadInt32(74936) <> 0
     End Sub
 
-    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Call CheckUpdate_Bill(Me)
         Call unSelectToolMain(Me)
     End Sub
 
-    Private Sub OnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             ' Select Case runs only the first matching case, so if two table entries hold the same
             ' key only the earlier handler runs. A key with no match is ignored.
@@ -54,7 +54,7 @@ Partial Public Class frmInvoiceMain
     ''' <summary>
     ''' Applies display defaults to the form, the search controls and the invoice grid.
     ''' </summary>
-    Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CByte throws OverflowException if the stored value lies outside 0 to 255.
         FuelHolder.Run(LocaleHolder.Run(StringTable2.GetString(538), ConstantTable.ReadSingle(74968), CType(ConstantTable.ReadInt32(74972), System.Drawing.FontStyle), CType(ConstantTable.ReadInt32(74976), System.Drawing.GraphicsUnit), CByte(ConstantTable.ReadInt32(74980))))
         Holder049.Attach(Me, ConstantTable.ReadInt32(74984) <> 0)

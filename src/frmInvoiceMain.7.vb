@@ -116,7 +116,7 @@ Partial Public Class frmInvoiceMain
 
     End Sub
 
-    Private Sub OnMainFormShown(sender As Object, e As EventArgs)
+    Private Sub OnMainFormShown(sender As Object, e As EventArgs) Handles btnExit.Click
         Support.SlotHolder062.Invoke(Me)
     End Sub
 
@@ -149,7 +149,7 @@ Partial Public Class frmInvoiceMain
     ''' Reload handler: in quiet mode it warns and stops when the count is over the limit; otherwise
     ''' it writes the load flags and opens the detail window.
     ''' </summary>
-    Private Sub RefreshInvoiceState(sender As Object, e As EventArgs)
+    Private Sub RefreshInvoiceState(sender As Object, e As EventArgs) Handles btnClearForm.Click
         Dim check As Boolean = Support.AppFlags.IsQuietMode
         If check Then
             Support.DatabaseModule.SqlText = Support.StringTable2.GetString(31633)
@@ -169,7 +169,7 @@ Partial Public Class frmInvoiceMain
         OpenInvoiceDetail()
     End Sub
 
-    Private Sub SaveInvoice2(sender As Object, e As EventArgs)
+    Private Sub SaveInvoice2(sender As Object, e As EventArgs) Handles btnRefresh.Click
         Try
             ' The check box state, as 1 or 0, is compared with a stored value to choose between
             ' the two table layouts.
@@ -195,7 +195,7 @@ Partial Public Class frmInvoiceMain
     ''' Opens the detail window for the grid's current value, unless the grid test or the value
     ''' checks stop it first.
     ''' </summary>
-    Private Sub LoadInvoiceData(sender As Object, e As EventArgs)
+    Private Sub LoadInvoiceData(sender As Object, e As EventArgs) Handles btnEdit.Click, dgv.DoubleClick
         ' When the grid test matches the stored value, nothing is read and no flag changes.
         Dim skip As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76524)
         If skip Then

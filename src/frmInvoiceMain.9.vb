@@ -39,7 +39,7 @@ Partial Public Class frmInvoiceMain
 		' The connection is opened only when its state equals the stored value; in any other state
 		' it is used as it is.
 		If CInt(DatabaseModule.Connection.State) = ResourceReader.ReadInt32(77384) Then DatabaseModule.Connection.Open()
-		DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+		DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
 		DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
 		' b counts the rows read, starting from a stored value and stepping by another, and is
 		' shown in the count label.

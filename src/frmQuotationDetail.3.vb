@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports Support
 
 Partial Public Class frmQuotationDetail
     Inherits System.Windows.Forms.Form
@@ -16,7 +17,7 @@ Partial Public Class frmQuotationDetail
     ''' Runs before the focused control sees the key only because the form load sets KeyPreview to
     ''' True.
     ''' </summary>
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         'Add Key F5 for Save 
         Select Case (e.KeyCode)
@@ -35,7 +36,7 @@ Partial Public Class frmQuotationDetail
         End Select
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         With lblcaption
             .Font = New Font("", 12.0!, FontStyle.Bold, GraphicsUnit.Point, CType(186, Byte))
@@ -127,11 +128,11 @@ Partial Public Class frmQuotationDetail
 
         Try
             If chkShowAll.Checked Then
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New OleDb.OleDbCommand("", DatabaseModule.Connection)
             Else
-                DatabaseModule.Command = New SqlCommand("", DatabaseModule.Connection)
+                DatabaseModule.Command = New OleDb.OleDbCommand("", DatabaseModule.Connection)
             End If
-            DatabaseModule.Adapter = New SqlDataAdapter(DatabaseModule.Command)
+            DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(DatabaseModule.Command)
             DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
             DatabaseModule.Adapter.Dispose()
             DatabaseModule.Command.Dispose()

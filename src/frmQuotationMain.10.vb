@@ -13,12 +13,12 @@ Partial Public Class frmQuotationMain
 
         ' In quiet mode nothing is deleted; only an information message is shown.
         If AppFlags.IsQuietMode = True Then
-            MessageBox.Show(ClsBillXPressRes.LoadResourceString(31967), ClsBillXPressRes.LoadResourceString(9311), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(StringTable2.GetString(31967), StringTable2.GetString(9311), MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             Dim nSelectedRows() As Integer = gvOrderView.GetSelectedRows()
             If nSelectedRows.Length > 0 Then
                 ' The default button is No, so pressing Enter keeps the quotations.
-                Dim nResponse As Byte = MessageBox.Show(ClsBillXPressRes.LoadResourceString(34148), ClsBillXPressRes.LoadResourceString(32208), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                Dim nResponse As Byte = MessageBox.Show(StringTable2.GetString(34148), StringTable2.GetString(32208), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If nResponse = vbNo Then Exit Sub
             End If
 
@@ -31,17 +31,17 @@ Partial Public Class frmQuotationMain
             ' Runs from the last selected row to the first, so deleting a row does not shift the
             ' handles of rows still to be processed.
             For nLP = nSelectedRows.Length - 1 To 0 Step -1
-                If CLng(gvOrderView.GetRowCellValue(gvOrderView.FocusedRowHandle, gvOrderView.Columns(ClsBillXPressRes.LoadResourceString(205762))).ToString) = 0 Then Exit Sub
+                If CLng(QuotationGridView.GetRowCellValue(QuotationGridView.FocusedRowHandle, QuotationGridView.Columns(StringTable2.GetString(205762))).ToString) = 0 Then Exit Sub
                 nRowHandle = nSelectedRows(nLP)
-                If (nRowHandle < 0) = False Then nQuotationId = CLng(gvOrderView.GetRowCellValue(nRowHandle, ClsBillXPressRes.LoadResourceString(205762)))
-                strSql = ClsBillXPressRes.LoadResourceString(228037) & nQuotationId
+                If (nRowHandle < 0) = False Then nQuotationId = CLng(QuotationGridView.GetRowCellValue(nRowHandle, StringTable2.GetString(205762)))
+                strSql = StringTable2.GetString(228037) & nQuotationId
                 ' The second statement runs only when the first one succeeds.
                 If _database.ExecuteQuery(strSql) = True Then
-                    strSql = ClsBillXPressRes.LoadResourceString(219809) & nQuotationId
+                    strSql = StringTable2.GetString(219809) & nQuotationId
                     Dim bDeleted As Boolean = _database.ExecuteQuery(strSql)
                 End If
                 gvOrderView.DeleteRow(nRowHandle)
-                lblRecordCount.Text = ClsBillXPressRes.LoadResourceString(29531) & gvOrderView.RowCount & ClsBillXPressRes.LoadResourceString(29550)
+                lblRecordCount.Text = StringTable2.GetString(29531) & QuotationGridView.RowCount & StringTable2.GetString(29550)
                 ' Keeps the info label 5 pixels right of the count label, whose width changes with
                 ' its text. For example, Left 10 and Width 80 put it at 95.
                 lblRecordInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 5
@@ -62,7 +62,7 @@ Partial Public Class frmQuotationMain
         If gHitInfo.InColumn Then Exit Sub
 
         Try
-            _cachedTotal = CLng(gvOrderView.GetRowCellValue(gvOrderView.FocusedRowHandle, gvOrderView.Columns(ClsBillXPressRes.LoadResourceString(205762))).ToString)
+            _cachedTotal = CLng(QuotationGridView.GetRowCellValue(QuotationGridView.FocusedRowHandle, QuotationGridView.Columns(StringTable2.GetString(205762))).ToString)
             ' Only a positive value opens the detail.
             If IsNothing(_cachedTotal) Or (_cachedTotal > 0) = False Then Exit Sub
             If TryCast(gcOrder.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Exit Sub
@@ -76,7 +76,7 @@ Partial Public Class frmQuotationMain
             DatabaseModule.IsRowChanged = False
             AppFlags.IsOpeningDetail = False
         Catch ex As Exception
-            MessageBox.Show(ex.Message, ClsBillXPressRes.LoadResourceString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message, StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -88,14 +88,14 @@ Partial Public Class frmQuotationMain
         If e.KeyCode = System.Windows.Forms.Keys.Delete Then
             ' Marking the key as handled stops the control's own Delete handling.
             e.Handled = True
-            Call ShowWarningMessage(ClsBillXPressRes.LoadResourceString(11733))
+            Call ShowWarningMessage(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub HandleAlternateKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = System.Windows.Forms.Keys.Delete Then
             e.Handled = True
-            Call ShowWarningMessage(ClsBillXPressRes.LoadResourceString(11733))
+            Call ShowWarningMessage(StringTable2.GetString(11733))
         End If
     End Sub
 End Class

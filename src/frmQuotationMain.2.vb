@@ -1,3 +1,4 @@
+Imports Support
 Imports ActiveReports
 Imports BelriRia.clsCommon
 

@@ -1,3 +1,4 @@
+Imports Support
 Imports BelriRia.BaseFunctions
 Imports DevExpress.XtraPrinting
 Imports System.Management

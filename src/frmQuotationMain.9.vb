@@ -34,7 +34,7 @@ Partial Public Class frmQuotationMain
 
         ' The connection is shared and stays open after this method.
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(107100) Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
         ' RowCount counts every row read. It is shown in lblCount.
         RowCount = ResourceReader.ReadInt32(107104)
@@ -61,7 +61,7 @@ Partial Public Class frmQuotationMain
         Return _quotationTable
     End Function
 
-    Private Sub HandleSaveRequest(sender As Object, e As EventArgs)
+    Private Sub HandleSaveRequest(sender As Object, e As EventArgs) Handles ButtonItem3.Click
         Dim QuotationID As Long
         If Not (TryCast(Me.gcQuotations.MainView, GridView).RowCount = ResourceReader.ReadInt32(107164)) Then
             QuotationID = CLng(Me.gvQuotations.GetRowCellValue(Me.gvQuotations.FocusedRowHandle, Me.gvQuotations.Columns(StringTable2.GetString(205762))))

@@ -1,3 +1,5 @@
+Imports A = Support
+
 Partial Public Class frmQuotationMain
     Dim _cachedTotal As Long
     Private _isFeatureEnabled As Boolean

@@ -13,25 +13,25 @@ Partial Public Class frmQuotationToInvoice
         If bolOnRowClick = True Then
             If lngSelectedQuotationId = ResourceReader.ReadInt32(108848) Then
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(224304) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(28728) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(28785) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(28848) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37719) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37770) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37819) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37880) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37933) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(37988) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(222541) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(28968) &
-                    Trim(txtSearchBy.Text).Replace("'", "''") & StringTable2.GetString(29031) &
-                    RecordStore.Product.CompanyId & StringTable2.GetString(229899)
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28728) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28785) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28848) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37719) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37770) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37819) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37880) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37933) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(37988) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(222541) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(28968) &
+                    Trim(txtSearch.Text).Replace("'", "''") & StringTable2.GetString(29031) &
+                    RecordStore.Defaults.MasterCompanyId & StringTable2.GetString(229899)
             Else
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(229986) & lngSelectedQuotationId &
-                    StringTable2.GetString(38279) & RecordStore.Product.CompanyId & StringTable2.GetString(229899)
+                    StringTable2.GetString(38279) & RecordStore.Defaults.MasterCompanyId & StringTable2.GetString(229899)
             End If
         Else
-            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(38322) & RecordStore.Product.CompanyId & StringTable2.GetString(229899)
+            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(38322) & RecordStore.Defaults.MasterCompanyId & StringTable2.GetString(229899)
         End If
 
         _dataTable = New DataTable()
@@ -45,7 +45,7 @@ Partial Public Class frmQuotationToInvoice
         _dataTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
 
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(108996) Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New System.Data.OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
 
         lngRow = ResourceReader.ReadInt32(109000)
@@ -66,18 +66,18 @@ Partial Public Class frmQuotationToInvoice
 
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
-        txtSearchBy.Text = ""
-        txtSearchBy.Focus()
-        lblTotalRecords.Text = StringTable2.GetString(29531) & lngRow & StringTable2.GetString(29550)
+        txtSearch.Text = ""
+        txtSearch.Focus()
+        lblRecordCount.Text = StringTable2.GetString(29531) & lngRow & StringTable2.GetString(29550)
 
         Return _dataTable
     End Function
 
-    Private Sub CloseForm(sender As Object, e As EventArgs)
+    Private Sub CloseForm(sender As Object, e As EventArgs) Handles btnClose.Click
         Me.Dispose()
     End Sub
 
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
 End Class

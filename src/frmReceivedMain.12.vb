@@ -7,7 +7,7 @@ Partial Public Class frmReceivedMain
     ''' Rebinds gcDetails to a newly built received table and adds three group summaries. Nothing is
     ''' changed when the database check matches its stored value.
     ''' </summary>
-    Private Sub BuildGridSummaryOnConfirm(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BuildGridSummaryOnConfirm(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyFilterBtn.Click
         Dim confirmResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.RebuildPrompt)
         Dim summary1, summary2, summary3 As DevExpress.XtraGrid.GridGroupSummaryItem
         ' The initialized flag becomes 1 or 0 so it can be compared with a stored integer. When
@@ -58,7 +58,7 @@ Partial Public Class frmReceivedMain
         End If
     End Sub
 
-    Private Sub SaveAndOpenReport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveAndOpenReport(ByVal sender As Object, ByVal e As EventArgs) Handles ExportExcelItem.Click
         Dim saveDialog As SaveFileDialog
         ' The whole export is skipped when the view check equals the stored value. The
         ' ExtraCharges calls are skipped with it.
@@ -102,7 +102,7 @@ Partial Public Class frmReceivedMain
         End If
     End Sub
 
-    Private Sub ExportReportPreview(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ExportReportPreview(ByVal sender As Object, ByVal e As EventArgs) Handles PrintItem.Click
         Dim saveDialog As SaveFileDialog
         Dim printLink As DevExpress.XtraPrinting.PrintableComponentLink
         Dim printSystem As DevExpress.XtraPrinting.PrintingSystem
@@ -132,7 +132,7 @@ Partial Public Class frmReceivedMain
         End If
     End Sub
 
-    Private Sub AddReceivedGroupSummaries(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddReceivedGroupSummaries(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyFilterItem.Click
         Dim confirmResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SummaryPrompt)
         ' Uses the same 1/0 comparison as BuildGridSummaryOnConfirm. This table is built with
         ' AppFlags.CurrentMode as well.

@@ -11,7 +11,7 @@ Partial Public Class frmReceivedMain
     Friend WithEvents ThirdLabel As System.Windows.Forms.Label
     Friend WithEvents SaleCustomerItem As DevComponents.DotNetBar.ButtonItem
 
-    Private Sub HandleLoad(sender As Object, e As EventArgs)
+    Private Sub HandleLoad(sender As Object, e As EventArgs) Handles Me.Activated
         ' Reloads only on the first call or after the name or customer code has changed; later
         ' calls with all flags clear leave the lists as they are.
         If (isActive = False Or isChangeName Or isChangeCodeCust) Then 'hỗ trợ chức năng chuyển nhóm ncc
@@ -29,12 +29,12 @@ Partial Public Class frmReceivedMain
         isChangeName = False
     End Sub
 
-    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Global.Support.SlotHolder062.Attach(Me)
         CloseOtherForm(Me)
     End Sub
 
-    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' KeyData includes modifier bits, so Shift+F1 or Ctrl+F5 match no case.
         Dim KeyPress As Keys = CType(e.KeyData, Keys)
         Select Case KeyPress
@@ -55,7 +55,7 @@ Partial Public Class frmReceivedMain
         End Select
     End Sub
 
-    Private Sub ApplyFormSettings(sender As Object, e As EventArgs)
+    Private Sub ApplyFormSettings(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor 'Change mouse cursor
         cDonVi.Items.Clear()
         cDonVi.Items.Add(SP_DON_VI_SUB_STRING.Trim)

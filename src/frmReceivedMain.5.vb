@@ -40,7 +40,7 @@ Partial Public Class frmReceivedMain
             If Connection.State = ConnectionState.Closed Then
                 Connection.Open()
             End If
-            Command = New SqlCommand(SqlText, Connection)
+            Command = New OleDb.OleDbCommand(SqlText, Connection)
             Reader = Command.ExecuteReader()
             count = 0
             While Reader.Read()

@@ -1,3 +1,4 @@
+Imports Support
 Imports BelriRia.DataSources
 Imports BelriRia.Help
 Imports BelriRia.Inventory
@@ -152,12 +153,12 @@ Partial Public Class frmReceivedMain
 
     End Sub
 
-    Private Sub frmReceivedMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmReceivedMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' The title bar is refreshed each time this form becomes active.
         LoadUserInfoOnTitlBar(Me)
     End Sub
 
-    Private Sub frmReceivedMain_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmReceivedMain_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
     End Sub
 
     Private Sub DisplayEditForm()
@@ -184,7 +185,7 @@ Partial Public Class frmReceivedMain
     Private Sub ToolStripButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertItem.Click
         '   Can we display the Detail form
         Try
             If Not CanAddNewRecord() Then Exit Sub
@@ -198,7 +199,7 @@ Partial Public Class frmReceivedMain
         End Try
     End Sub
 
-    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshItem.Click
         Try
             ' chkTaxView picks which table and grid setup are loaded. The data source is replaced
             ' before the grid is initialized.
@@ -216,7 +217,7 @@ Partial Public Class frmReceivedMain
         End Try
     End Sub
 
-    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditItem.Click, GridView.DoubleClick
         ' An empty grid has no row to edit, so nothing happens.
         If CType(GridControl1.MainView, GridView).RowCount = 0 Then
         Else

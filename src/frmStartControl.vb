@@ -6,8 +6,7 @@ Partial Public Class frmStartControl
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me._components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmStartControl))
+        Me.components = New System.ComponentModel.Container()
         Me.slidePanel1 = New DevComponents.DotNetBar.Controls.SlidePanel()
         Me.itemPanel1 = New DevComponents.DotNetBar.ItemPanel()
         Me.itemContainer1 = New DevComponents.DotNetBar.ItemContainer()
@@ -18,7 +17,14 @@ Partial Public Class frmStartControl
         Me.tileReports = New DevComponents.DotNetBar.Metro.MetroTileItem()
         Me.tileHelp = New DevComponents.DotNetBar.Metro.MetroTileItem()
         Me.tileAbout = New DevComponents.DotNetBar.Metro.MetroTileItem()
-        Me.Timer1 = New System.Windows.Forms.Timer(Me._components)
+        Me.TileCustomer = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileEmployee = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileProduct = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileInvoice = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileQuotation = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileQuoToInv = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.TileCashToInvoice = New DevComponents.DotNetBar.Metro.MetroTileItem()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.slidePanel2 = New DevComponents.DotNetBar.Controls.SlidePanel()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.PanelEx1 = New DevComponents.DotNetBar.PanelEx()
@@ -78,13 +84,13 @@ Partial Public Class frmStartControl
         Me.itemContainer1.Name = "itemContainer1"
         Me.itemContainer1.ResizeItemsToFit = False
         Me.itemContainer1.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.tileSales, Me.tilePurchases, Me.tileStockManagement, Me.tileConfiguration, Me.tileReports, Me.tileHelp, Me.tileAbout})
+        Me.itemContainer1.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.TileCustomer, Me.TileEmployee, Me.TileProduct, Me.TileInvoice, Me.TileQuotation, Me.TileQuoToInv, Me.TileCashToInvoice})
         Me.itemContainer1.TitleMouseOverStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.itemContainer1.TitleStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         '
         'tileSales
         '
         Me.tileSales.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileSales.Image = CType(resources.GetObject("tileSales.Image"), System.Drawing.Image)
         Me.tileSales.Name = "tileSales"
         Me.tileSales.SymbolColor = System.Drawing.Color.Empty
         Me.tileSales.Text = "SALES"
@@ -104,7 +110,6 @@ Partial Public Class frmStartControl
         'tilePurchases
         '
         Me.tilePurchases.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tilePurchases.Image = CType(resources.GetObject("tilePurchases.Image"), System.Drawing.Image)
         Me.tilePurchases.Name = "tilePurchases"
         Me.tilePurchases.SymbolColor = System.Drawing.Color.Empty
         Me.tilePurchases.Text = "PURCHASES"
@@ -122,7 +127,6 @@ Partial Public Class frmStartControl
         'tileStockManagement
         '
         Me.tileStockManagement.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileStockManagement.Image = CType(resources.GetObject("tileStockManagement.Image"), System.Drawing.Image)
         Me.tileStockManagement.Name = "tileStockManagement"
         Me.tileStockManagement.SymbolColor = System.Drawing.Color.Empty
         Me.tileStockManagement.Text = "STOCK MGT"
@@ -142,7 +146,6 @@ Partial Public Class frmStartControl
         'tileConfiguration
         '
         Me.tileConfiguration.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileConfiguration.Image = CType(resources.GetObject("tileConfiguration.Image"), System.Drawing.Image)
         Me.tileConfiguration.Name = "tileConfiguration"
         Me.tileConfiguration.SymbolColor = System.Drawing.Color.Empty
         Me.tileConfiguration.Text = "CONFIGURATION"
@@ -162,7 +165,6 @@ Partial Public Class frmStartControl
         'tileReports
         '
         Me.tileReports.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileReports.Image = CType(resources.GetObject("tileReports.Image"), System.Drawing.Image)
         Me.tileReports.ImageIndent = New System.Drawing.Point(10, 0)
         Me.tileReports.ImageTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
         Me.tileReports.Name = "tileReports"
@@ -184,7 +186,6 @@ Partial Public Class frmStartControl
         'tileHelp
         '
         Me.tileHelp.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileHelp.Image = CType(resources.GetObject("tileHelp.Image"), System.Drawing.Image)
         Me.tileHelp.ImageIndent = New System.Drawing.Point(10, 0)
         Me.tileHelp.ImageTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
         Me.tileHelp.Name = "tileHelp"
@@ -206,7 +207,6 @@ Partial Public Class frmStartControl
         'tileAbout
         '
         Me.tileAbout.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.tileAbout.Image = CType(resources.GetObject("tileAbout.Image"), System.Drawing.Image)
         Me.tileAbout.ImageIndent = New System.Drawing.Point(10, 0)
         Me.tileAbout.ImageTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
         Me.tileAbout.Name = "tileAbout"
@@ -224,6 +224,69 @@ Partial Public Class frmStartControl
         Me.tileAbout.TileStyle.PaddingTop = 4
         Me.tileAbout.TileStyle.TextColor = System.Drawing.Color.White
         Me.tileAbout.TitleText = ""
+        '
+        'TileCustomer
+        '
+        Me.TileCustomer.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileCustomer.Name = "TileCustomer"
+        Me.TileCustomer.Text = "CUSTOMER"
+        Me.TileCustomer.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileCustomer.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileCustomer.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileEmployee
+        '
+        Me.TileEmployee.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileEmployee.Name = "TileEmployee"
+        Me.TileEmployee.Text = "EMPLOYEE"
+        Me.TileEmployee.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileEmployee.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileEmployee.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileProduct
+        '
+        Me.TileProduct.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileProduct.Name = "TileProduct"
+        Me.TileProduct.Text = "PRODUCT"
+        Me.TileProduct.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileProduct.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileProduct.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileInvoice
+        '
+        Me.TileInvoice.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileInvoice.Name = "TileInvoice"
+        Me.TileInvoice.Text = "INVOICE"
+        Me.TileInvoice.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileInvoice.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileInvoice.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileQuotation
+        '
+        Me.TileQuotation.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileQuotation.Name = "TileQuotation"
+        Me.TileQuotation.Text = "QUOTATION"
+        Me.TileQuotation.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileQuotation.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileQuotation.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileQuoToInv
+        '
+        Me.TileQuoToInv.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileQuoToInv.Name = "TileQuoToInv"
+        Me.TileQuoToInv.Text = "QUOTATION TO INVOICE"
+        Me.TileQuoToInv.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileQuoToInv.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileQuoToInv.TileStyle.TextColor = System.Drawing.Color.White
+        '
+        'TileCashToInvoice
+        '
+        Me.TileCashToInvoice.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TileCashToInvoice.Name = "TileCashToInvoice"
+        Me.TileCashToInvoice.Text = "CASH TO INVOICE"
+        Me.TileCashToInvoice.TileColor = DevComponents.DotNetBar.Metro.eMetroTileColor.Blue
+        Me.TileCashToInvoice.TileSize = New System.Drawing.Size(142, 159)
+        Me.TileCashToInvoice.TileStyle.TextColor = System.Drawing.Color.White
         '
         'Timer1
         '
@@ -289,7 +352,6 @@ Partial Public Class frmStartControl
         '
         'Pic
         '
-        Me.Pic.Image = CType(resources.GetObject("Pic.Image"), System.Drawing.Image)
         Me.Pic.Location = New System.Drawing.Point(63, 7)
         Me.Pic.Name = "Pic"
         Me.Pic.Size = New System.Drawing.Size(31, 21)
@@ -329,7 +391,6 @@ Partial Public Class frmStartControl
         '
         'PicClose
         '
-        Me.PicClose.Image = CType(resources.GetObject("PicClose.Image"), System.Drawing.Image)
         Me.PicClose.Location = New System.Drawing.Point(98, 8)
         Me.PicClose.Name = "PicClose"
         Me.PicClose.Size = New System.Drawing.Size(31, 21)
@@ -369,7 +430,6 @@ Partial Public Class frmStartControl
         '
         'PicMaximize
         '
-        Me.PicMaximize.Image = CType(resources.GetObject("PicMaximize.Image"), System.Drawing.Image)
         Me.PicMaximize.Location = New System.Drawing.Point(63, 7)
         Me.PicMaximize.Name = "PicMaximize"
         Me.PicMaximize.Size = New System.Drawing.Size(31, 21)

@@ -59,6 +59,34 @@ Namespace Global.Support
             Public BarcodeSettings As String
             ''' <summary>The logo's file name, under the program's data folder.</summary>
             Public LogoFile As String
+            ''' <summary>Company address and phone on the invoice cover page in the English layout.</summary>
+            Public UseEnglish As Boolean
+            ''' <summary>The batch type whose invoices the invoice list shows.</summary>
+            Public BatchType As Integer
+            ''' <summary>The quotation window's defaults: report layout, next number, payment term,
+            ''' remarks, days of validity and status of a new quotation.</summary>
+            Public DocumentTypeIndex As Integer
+            Public QuotationNo As Long
+            Public PaymentTermIndex As Integer
+            Public Remarks As String
+            Public ValidityDays As Integer
+            Public StatusId As Integer
+            ''' <summary>The quotation whose header the quotation window reads.</summary>
+            Public Value As Integer
+            ''' <summary>The branch whose quotations the quotation list shows, and the query that
+            ''' lists them by date.</summary>
+            Public BranchID As Long
+            Public Setting As String
+            ''' <summary>Whether the receipts print the customer's previous balance.</summary>
+            Public ShowPreviousDue As Boolean
+            ''' <summary>The back colour of a box that the invoice window locks, and the customer
+            ''' type whose prices the invoice window reads.</summary>
+            Public DisabledBackColor As Color
+            Public CWholeSale As Integer
+            ''' <summary>Whether the quotations print the company's notes, its notification lines and the
+            ''' estimate note, and whether they print NotePrintDefault in place of the quotation's note.</summary>
+            Public PrintNotification, PrintAdditionalNotification, PrintEstimationNote, PrintNoteAuto As Boolean
+            Public NotePrintDefault As String
         End Structure
 
         Public Structure ReceiptRecord
@@ -139,12 +167,23 @@ Namespace Global.Support
             Public Sequence As Byte
             Public Count As Integer
             Public IsDeleted As Boolean
+            ''' <summary>
+            ''' The company's bank, branch address, header, footer and note texts and order details that the
+            ''' A4 receipts print, with the switches that show each.
+            ''' </summary>
+            Public AddressLine2, AlternateAddress, Ward, DireccionSucursal, ShortName, BankName, JobNumber, PONumber, MiscComment, FinanceComment, CompanyNote, HeaderNote, TopNote, BottomNote, ReceiptTitle, ReceiptNoteAlt, AlternateNotes, ReceivedFrom, FooterNote2, FooterLine1, FooterLine2, DefaultFooterText, LegalNotice, SerialReference, ServiceCode, ModeTerms, FreightTerms, NumberOfDecimals As String
+            Public ShowTopNote, ShowBottomNote, ShowSubHeader, ShowRegNo, ShowBalance, ShowLabels, ShowServiceCode, UseSerialReference, IsBilingual As Boolean
             ''' <summary>The cash window's last position flags and its total calculation mode (0 to 3).</summary>
             Public LastPosition As Byte
             Public CalculationMode As Integer
             ''' <summary>Which bills the cash list's bill search shows.</summary>
             Public PBrowseFlag As Byte
             ''' <summary>
+            ''' The company's address parts, second phone and fax, bank account and the header, footer and
+            ''' note texts that the tax receipts print, with the switches that show each.
+            ''' </summary>
+            Public Phone2, Fax2, Number, HouseNo, Building, Apartment, Sector, Municipality, Activity, CustomerName, BankAccount, TaxDetails, CaptionText, Extra1Text, Extra2Text, Note1Key, Note2Key, LegendText, AlternateContactLine, SecondLogoFile, RegistrationText As String
+            Public ShowPhones, ShowPhoneLabels, UseTradeName, AltAddressFormat, IsForeign, IsHeadOffice, ShowAddress, ShowHeader1, ShowHeader2, ShowHeaderNote, ShowFooterNote, ShowCompanyName, ShowCashier, ShowPaid, ShowSecondLogo, PrintHeaderText, PrintFooterText, ShowExtra1, ShowExtra2, ShowNote1, ShowNote2, ShowLegend, ShowBankAccount As Boolean
             ''' A new bill's days until due and its account, and the company's further address lines,
             ''' second name and address layout that the printed bills show.
             ''' </summary>
@@ -171,7 +210,35 @@ Namespace Global.Support
             ''' </summary>
             Public CompanyName, Website, Street, Area, Provincia, LogoFile, StampFile, SealFile, BookPageTag, Mode, HeaderLine1, HeaderLine2, HeaderText1, HeaderText2, BillHeader1, BillHeader2, BillFooter1, FooterText, FooterMessage, BelriRiaware, Pie, ReceiptNote, ReceiptNotes, RegistryNote As String
             Public SlipFormat, PaperSizeOption, DiscountMode, ReceiptMode, RetentionMode As Integer
+            ''' <summary>Whether the receipts print the header and the footer text.</summary>
+            Public ShowHeader, ShowFooter As Boolean
+            ''' <summary>
+            ''' The company's further details that the receipts print. UseLocalLabels picks the local
+            ''' caption set for the phone numbers and the address layout.
+            ''' </summary>
+            Public Mobile, CompanyNameEnglish, TradeName, Tagline, SignatureFile, LegalForm, LicenseNo, RegistrationNo, ContactLine As String
+            Public UseLocalLabels, ShowSignature, ShowCaption, ShowPaymentDate, IsInternational As Boolean
             Public DirectPrint, FormatoAlternativo, ShowLogo, ShowDate, ShowStamp, ShowSeal, ShowPhone, ShowPrintDate, ShowTaxId, ShowBookPage, ShowDetails, ShowFullAddress, ShowTransNumber As Boolean
+            ''' <summary>The footer note, slogan, stamp text and validity date that the printed quotations show.</summary>
+            Public FooterNote As String
+            Public Slogan As String
+            Public StampText As String
+            Public ShowSlogan As Boolean
+            Public ShowValidityDate As Boolean
+            ''' <summary>
+            ''' The invoice window's defaults for a new invoice: its number, customer, payment term,
+            ''' currency, place of supply, transport, delivery terms, notes, declaration, terms, credit
+            ''' days, bank and reverse charge.
+            ''' </summary>
+            Public NextInvoiceNo As Long
+            Public DefaultCustomerId, DefaultCreditDays, DefaultBankId As Integer
+            Public DefaultPayTerm, DefaultCurrency, DefaultPlaceOfSupply, DefaultTransportMode, DefaultTermsOfDelivery, DefaultNotes, DefaultDeclaration, DefaultTerms As String
+            Public DefaultReverseCharge As Boolean
+            ''' The company's details that the A402 quotation prints besides those above: the dialling
+            ''' prefix before its phone and fax, the preposition before the city, the English address,
+            ''' phones and country, the certified e-mail, a second note and the two notification lines.
+            ''' </summary>
+            Public PhonePrefix, CityPreposition, PhoneEnglish, FaxEnglish, AddressEnglish, CityEnglish, CityPrepositionEnglish, CountryEnglish, CertifiedEmail, Notes2, NotificationLine1, NotificationLine2 As String
         End Structure
     End Module
 End Namespace
