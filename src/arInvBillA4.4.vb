@@ -10,28 +10,28 @@ Partial Public Class arInvBillA4
 
         Dim Frm As frmInvBillDetail = frmInvBillDetail
 
-        With frmInvBillDetail
+        With frmInvBill
 
-            ' Inside this inner With, a leading dot refers to Frm. After its End With, the dot
-            ' refers to the outer With's window again; both are the bill window.
+            ' Inside this inner With, a leading dot refers to Frm, not frmInvBill. After its End
+            ' With, the dot refers to frmInvBill again.
             With Frm
 
-                Me.txtInvCurr.Text = Math.Round(CDbl(.txtInvTotalBeforDisc.Text), 2)
-                Me.txtInvDisValue.Text = Math.Round(CDbl(.txtTotalDiscValue.Text), 2)
+                Me.txtInvCurr.Text = Math.Round(.txtInvTotalBeforDisc.Text, 2)
+                Me.txtInvDisValue.Text = Math.Round(.txtTotalDiscValue.Text, 2)
 
-                Me.txtInvAllTotalAfterDisc.Text = Math.Round(CDbl(.txtInvTotalAftertDisc.Text), 2)
+                Me.txtInvAllTotalAfterDisc.Text = Math.Round(.txtInvTotalAftertDisc.Text, 2)
                 ' Only the part before the first "." is compared to zero. For example, "0.75"
                 ' prints 0.75 and "12.50" prints blank.
                 Dim invBuyPrice As String() = .txtInvBuyPrice.Text.Split(".")
                 If (invBuyPrice(0)) = 0 Then
-                    Me.txtInvbuyDel.Text = Math.Round(CDbl(.txtInvBuyPrice.Text), 2)
+                    Me.txtInvbuyDel.Text = Math.Round(.txtInvBuyPrice.Text, 2)
                 Else
                     Me.txtInvbuyDel.Text = ""
                 End If
 
                 If .chkBuyPrice.Checked Then
                     If IsEmptyThenNull(.txtBuyCurr.Text) = "€" Then
-                        Me.txtbuyprice.Text = Math.Round(CDbl(If(IsEmptyThenNull(.txtBuyForCurr.Text) = "", "0", .txtBuyForCurr.Text)), 2)
+                        Me.txtbuyprice.Text = Math.Round(If(IsEmptyThenNull(.txtBuyForCurr.Text) = "", "0", .txtBuyForCurr.Text), 2)
                         Me.txtbuycur.Text = .txtBuyCurr.Text
                     Else
                         Me.txtbuyprice.Text = Math.Round(IIf(IsEmptyThenNull(.txtInvBuyPrice.Text) = "", "0", .txtInvBuyPrice.Text), 2)
@@ -43,7 +43,7 @@ Partial Public Class arInvBillA4
 
                 If .chkSellPrice.Checked Then
                     If IsEmptyThenNull(.txtSellCurr.Text) = "€" Then
-                        Me.txtsellprice.Text = Math.Round(CDbl(If(IsEmptyThenNull(.txtSellforCurr.Text) = "", "0", .txtSellforCurr.Text)), 2)
+                        Me.txtsellprice.Text = Math.Round(If(IsEmptyThenNull(.txtSellforCurr.Text) = "", "0", .txtSellforCurr.Text), 2)
                         ' This branch also writes txtbuycur, so when both price boxes are checked
                         ' the sell currency is the one shown.
                         Me.txtbuycur.Text = .txtSellCurr.Text
@@ -65,14 +65,14 @@ Partial Public Class arInvBillA4
                 If IsChecked(.chkdiscount) Then
                     If IsChecked(.radioPercent) Then
                         ' Math.Abs makes a negative discount print as a positive amount.
-                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(CDbl(.txtTotalDiscValue.Text))) + " " + Support.LocRM.GetString("This") + " " + CStr(Math.Abs(CDbl(.txtPercentValue.Text))) + " ", "")
+                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
+                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + GetTrsltn("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
                     ElseIf IsChecked(.radioValue) Then
-                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(CDbl(.txtTotalDiscValue.Text))) + " " + Support.LocRM.GetString("Currency") + " " + CStr(Math.Abs(CDbl(.txtORDERDISCOUNTVALUE.Text))) + " ", "")
+                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
+                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + GetTrsltn("Currency") + " " + CStr(Math.Abs(.txtORDERDISCOUNTVALUE.Text)) + " ", "")
                     ElseIf IsChecked(.rdSlice) Then
-                        Me.txtOrderArabicDiscount.Text = IIf(.txtOrderSliceQTY.Text <> "0", Support.LocRM.GetString("DiscCulc") + " " + .txtCurrencysym.Text + " " _
-                                                + CStr(Math.Abs(CDbl(.txtTotalDiscValue.Text))) + " " + Support.LocRM.GetString("DiscSlice") + " " + CStr(Math.Abs(CDbl(.txtOrderQTYValue.Text))) + " " + CStr(Math.Abs(CDbl(.txtOrderSliceQTY.Text))) + " " + Support.LocRM.GetString("Slice"), "")
+                        Me.txtOrderArabicDiscount.Text = IIf(.txtOrderSliceQTY.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
+                                                + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + GetTrsltn("DiscSlice") + " " + CStr(Math.Abs(.txtOrderQTYValue.Text)) + " " + CStr(Math.Abs(.txtOrderSliceQTY.Text)) + " " + GetTrsltn("Slice"), "")
                     End If
                 Else
                     Me.txtOrderArabicDiscount.Text = ""
@@ -91,28 +91,28 @@ Partial Public Class arInvBillA4
 
 
                 If Queries.IsInvTransTypeCashReturn(.InvoiceTypeID) Or Queries.IsInvTransTypeVisaReturn(.InvoiceTypeID) Or Queries.IsInvTransTypeCreditReturn(.InvoiceTypeID) Then
-                    Me.txtArabicTotwithTax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("Reasonofreturn") + " " + Support.LocRM.GetString("afterdiscounttax") + " " + Me.txtArabicTotalAftdiscount.Text
+                    Me.txtArabicTotwithTax.Text = GetTrsltn("Total") + " " + GetTrsltn("Reasonofreturn") + " " + GetTrsltn("afterdiscounttax") + " " + Me.txtArabicTotalAftdiscount.Text
                 Else
-                    Me.txtArabicTotwithTax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("afterdiscounttax") + " " + Me.txtArabicTotalAftdiscount.Text
+                    Me.txtArabicTotwithTax.Text = GetTrsltn("Total") + " " + GetTrsltn("afterdiscounttax") + " " + Me.txtArabicTotalAftdiscount.Text
                 End If
 
             End With
 
-            ' From here on, the dot refers to the outer With's window.
-            Me.txtCashTax.Text = Support.LocRM.GetString("Tax")
-            Me.txtCashdiscount.Text = Support.LocRM.GetString("Discount")
+            ' From here on, the dot refers to frmInvBill.
+            Me.txtCashTax.Text = GetTrsltn("Tax")
+            Me.txtCashdiscount.Text = GetTrsltn("Discount")
 
-            Me.txtCashunit.Text = Support.LocRM.GetString("Curr")
-            Me.txtCashSum.Text = Support.LocRM.GetString("SumItems")
-            Me.txtCashTotValue.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("TotalValue")
-            Me.txtCashTotalDisc.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("discount")
-            Me.txtCashTotAfterDisc.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("afterdiscount")
-            Me.txtCashTotaftertax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("afterdiscounttax")
+            Me.txtCashunit.Text = GetTrsltn("Curr")
+            Me.txtCashSum.Text = GetTrsltn("SumItems")
+            Me.txtCashTotValue.Text = GetTrsltn("Total") + " " + GetTrsltn("TotalValue")
+            Me.txtCashTotalDisc.Text = GetTrsltn("Total") + " " + GetTrsltn("discount")
+            Me.txtCashTotAfterDisc.Text = GetTrsltn("Total") + " " + GetTrsltn("afterdiscount")
+            Me.txtCashTotaftertax.Text = GetTrsltn("Total") + " " + GetTrsltn("afterdiscounttax")
 
             ' These two are rounded without multiplying by the currency rate, unlike the cash
             ' totals below them.
-            Me.txtInvCashTotalValue.Text = Math.Round(CDbl(.txtOrderCashSum.Text), 2)
-            Me.txtInvCashdiscount.Text = Math.Round(CDbl(.txtOrderCashDisc.Text), 2)
+            Me.txtInvCashTotalValue.Text = Math.Round(.txtOrderCashSum.Text, 2)
+            Me.txtInvCashdiscount.Text = Math.Round(.txtOrderCashDisc.Text, 2)
             Me.txtInvCashTotalAfterDisc.Text = Math.Round(.txtOrderCashTotal.Text * .txtcurrancyrate.Text, 2)
             Me.txtinvCashAfterTax.Text = Math.Round(.txtOrderCashTotalWithTax.Text * .txtcurrancyrate.Text, 2)
             Me.txtinvCashTax.Text = Math.Round(.txtOrderCashTax.Text * .txtcurrancyrate.Text, 2)
@@ -130,8 +130,8 @@ Partial Public Class arInvBillA4
                 Me.txtCashOrderDiscValue.Text = Math.Round(.txtOrderCashDisc.Text * .txtcurrancyrate.Text, 2)
                 ' Multiplying by 1 makes this a numeric test, so "0.00" counts as no discount
                 ' here.
-                Me.txtOrderCashArabicDiscount.Text = If(.txtPercentValue.Text * 1 <> 0, Support.LocRM.GetString("DiscCulc") + " " + Me.txtCurrencysym.Text + " " _
-                                        + CStr(Math.Abs(CDbl(.txtOrderCashDisc.Text))) + " " + Support.LocRM.GetString("This") + " " + CStr(Math.Abs(CDbl(.txtPercentValue.Text))) + " ", "")
+                Me.txtOrderCashArabicDiscount.Text = If(.txtPercentValue.Text * 1 <> 0, GetTrsltn("DiscCulc") + " " + Me.txtCurrencysym.Text + " " _
+                                        + CStr(Math.Abs(.txtOrderCashDisc.Text)) + " " + GetTrsltn("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
             Else
                 Me.txtCashOrderDiscValue.Text = ""
                 Me.txtOrderCashArabicDiscount.Text = ""
@@ -143,9 +143,9 @@ Partial Public Class arInvBillA4
 
             ' These checks get no invoice type ID, unlike the ones in the detail block above.
             If IsInvTransTypeCashReturn() Or IsInvTransTypeVisaReturn() Or IsInvTransTypeCreditReturn() Then
-                Me.txtArabicCashAfterTax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("Reasonofreturn") + " " + Support.LocRM.GetString("afterdiscounttax") + " " + Me.txtArabicCashAftDisccurrancy.Text
+                Me.txtArabicCashAfterTax.Text = GetTrsltn("Total") + " " + GetTrsltn("Reasonofreturn") + " " + GetTrsltn("afterdiscounttax") + " " + Me.txtArabicCashAftDisccurrancy.Text
             Else
-                Me.txtArabicCashAfterTax.Text = Support.LocRM.GetString("Total") + " " + Support.LocRM.GetString("afterdiscounttax") + " " + Me.txtArabicCashAftDisccurrancy.Text
+                Me.txtArabicCashAfterTax.Text = GetTrsltn("Total") + " " + GetTrsltn("afterdiscounttax") + " " + Me.txtArabicCashAftDisccurrancy.Text
             End If
             ' The slice section is always zeroed and hidden for the cash part.
             Me.txtSliceCashQty.Text = 0

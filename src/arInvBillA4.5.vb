@@ -9,15 +9,15 @@ Partial Public Class arInvBillA4
         ' Only an _instanceCount equal to the stored value gets the original title. Every other
         ' count gets the copy title.
         If _instanceCount = ResourceReader.ReadInt32(162140) Then
-            TextSetter.Invoke(TextBox49, Holder045.Invoke(ReportContext.ActiveDocument.InvBillDetail.HeaderInvoiceBox))
+            TextSetter.Invoke(TextBox49, Holder045.Invoke(ReportContext.ActiveDocument.Parmeter.txtTitleOriginal))
         Else
-            TextSetter.Invoke(TextBox49, Holder045.Invoke(ReportContext.ActiveDocument.InvBillDetail.HeaderInvoiceCopyBox))
+            TextSetter.Invoke(TextBox49, Holder045.Invoke(ReportContext.ActiveDocument.Parmeter.txtTitleCopy))
         End If
 
         ' A value outside 0 to 3 matches no case, so TextBox1 keeps whatever text and font it
         ' already had. All four cases use the same font name, string 295511, and differ only in
         ' the size and style read from ResourceReader.
-        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.InvBillDetail.cboFontSize)
+        Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.Parmeter.cboFontSize)
             Case 0
                 TextSetter.Invoke(TextBox1, StringTable2.GetString(85034))
                 Holder0452.Invoke(TextBox1, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(162144), CType(ResourceReader.ReadInt32(162148), FontStyle)))
@@ -37,7 +37,7 @@ Partial Public Class arInvBillA4
         ' else path both pass those four boxes values from InstanceHolder108, but each reads its
         ' own ResourceReader entries.
         If SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)) Then
-            If BoolConverter.Invoke(ReportContext.ActiveDocument.InvBillDetail.ShowLogoCheck) Then
+            If BoolConverter.Invoke(ReportContext.ActiveDocument.Parmeter.chkShowLogo) Then
                 InstanceHolder113.Invoke(Label14, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(Label14, ResourceReader.ReadInt32(162176) <> 0)
                 AssetHolder2.Invoke(Label14)
@@ -98,32 +98,32 @@ Partial Public Class arInvBillA4
         If If(RecordStore.Product.AltLayout, 1, 0) = ResourceReader.ReadInt32(162264) Then
             ' And does not short-circuit, so every SlotHolder106 call in these conditions runs
             ' even when an earlier comparison already fails.
-            If If(SlotHolder106.Call(RecordStore.Product.TaxNumber, String.Empty, ResourceReader.ReadInt32(162268) <> 0) = ResourceReader.ReadInt32(162272), 1, 0) = ResourceReader.ReadInt32(162276) And _
-               If(SlotHolder106.Call(RecordStore.Product.Branch, String.Empty, ResourceReader.ReadInt32(162280) <> 0) = ResourceReader.ReadInt32(162284), 1, 0) = ResourceReader.ReadInt32(162288) Then
-                strStkCode = SharedHolder138.Call(StringTable2.GetString(295710), RecordStore.Product.TaxNumber, StringTable2.GetString(295725), RecordStore.Product.Branch)
+            If If(SlotHolder106.Call(RecordStore.Product.TaxNo, String.Empty, ResourceReader.ReadInt32(162268) <> 0) = ResourceReader.ReadInt32(162272), 1, 0) = ResourceReader.ReadInt32(162276) And _
+               If(SlotHolder106.Call(RecordStore.Product.BranchNo, String.Empty, ResourceReader.ReadInt32(162280) <> 0) = ResourceReader.ReadInt32(162284), 1, 0) = ResourceReader.ReadInt32(162288) Then
+                strStkCode = SharedHolder138.Call(StringTable2.GetString(295710), RecordStore.Product.TaxNo, StringTable2.GetString(295725), RecordStore.Product.BranchNo)
             Else
-                If If(SlotHolder106.Call(RecordStore.Product.TaxNumber, String.Empty, ResourceReader.ReadInt32(162292) <> 0) = ResourceReader.ReadInt32(162296), 1, 0) = ResourceReader.ReadInt32(162300) And _
-                   SlotHolder106.Call(RecordStore.Product.Branch, String.Empty, ResourceReader.ReadInt32(162304) <> 0) = ResourceReader.ReadInt32(162308) Then
-                    strStkCode = DayHolder.Call(StringTable2.GetString(295710), RecordStore.Product.TaxNumber)
+                If If(SlotHolder106.Call(RecordStore.Product.TaxNo, String.Empty, ResourceReader.ReadInt32(162292) <> 0) = ResourceReader.ReadInt32(162296), 1, 0) = ResourceReader.ReadInt32(162300) And _
+                   SlotHolder106.Call(RecordStore.Product.BranchNo, String.Empty, ResourceReader.ReadInt32(162304) <> 0) = ResourceReader.ReadInt32(162308) Then
+                    strStkCode = DayHolder.Call(StringTable2.GetString(295710), RecordStore.Product.TaxNo)
                 Else
-                    If SlotHolder106.Call(RecordStore.Product.TaxNumber, String.Empty, ResourceReader.ReadInt32(162312) <> 0) = ResourceReader.ReadInt32(162316) And _
-                       If(SlotHolder106.Call(RecordStore.Product.Branch, String.Empty, ResourceReader.ReadInt32(162320) <> 0) = ResourceReader.ReadInt32(162324), 1, 0) = ResourceReader.ReadInt32(162328) Then
-                        strStkCode = DayHolder.Call(StringTable2.GetString(295746), RecordStore.Product.Branch)
+                    If SlotHolder106.Call(RecordStore.Product.TaxNo, String.Empty, ResourceReader.ReadInt32(162312) <> 0) = ResourceReader.ReadInt32(162316) And _
+                       If(SlotHolder106.Call(RecordStore.Product.BranchNo, String.Empty, ResourceReader.ReadInt32(162320) <> 0) = ResourceReader.ReadInt32(162324), 1, 0) = ResourceReader.ReadInt32(162328) Then
+                        strStkCode = DayHolder.Call(StringTable2.GetString(295746), RecordStore.Product.BranchNo)
                     End If
                 End If
             End If
         Else
-            If If(SlotHolder106.Call(RecordStore.Product.TaxNumber, String.Empty, ResourceReader.ReadInt32(162332) <> 0) = ResourceReader.ReadInt32(162336), 1, 0) = ResourceReader.ReadInt32(162340) And _
-               If(SlotHolder106.Call(RecordStore.Product.Branch, String.Empty, ResourceReader.ReadInt32(162344) <> 0) = ResourceReader.ReadInt32(162348), 1, 0) = ResourceReader.ReadInt32(162352) Then
-                strStkCode = SharedHolder138.Call(StringTable2.GetString(295765), RecordStore.Product.TaxNumber, StringTable2.GetString(295780), RecordStore.Product.Branch)
+            If If(SlotHolder106.Call(RecordStore.Product.TaxNo, String.Empty, ResourceReader.ReadInt32(162332) <> 0) = ResourceReader.ReadInt32(162336), 1, 0) = ResourceReader.ReadInt32(162340) And _
+               If(SlotHolder106.Call(RecordStore.Product.BranchNo, String.Empty, ResourceReader.ReadInt32(162344) <> 0) = ResourceReader.ReadInt32(162348), 1, 0) = ResourceReader.ReadInt32(162352) Then
+                strStkCode = SharedHolder138.Call(StringTable2.GetString(295765), RecordStore.Product.TaxNo, StringTable2.GetString(295780), RecordStore.Product.BranchNo)
             Else
-                If If(SlotHolder106.Call(RecordStore.Product.TaxNumber, String.Empty, ResourceReader.ReadInt32(162356) <> 0) = ResourceReader.ReadInt32(162360), 1, 0) = ResourceReader.ReadInt32(162364) And _
-                   SlotHolder106.Call(RecordStore.Product.Branch, String.Empty, ResourceReader.ReadInt32(162368) <> 0) = ResourceReader.ReadInt32(162372) Then
-                    strStkCode = DayHolder.Call(StringTable2.GetString(295765), RecordStore.Product.TaxNumber)
+                If If(SlotHolder106.Call(RecordStore.Product.TaxNo, String.Empty, ResourceReader.ReadInt32(162356) <> 0) = ResourceReader.ReadInt32(162360), 1, 0) = ResourceReader.ReadInt32(162364) And _
+                   SlotHolder106.Call(RecordStore.Product.BranchNo, String.Empty, ResourceReader.ReadInt32(162368) <> 0) = ResourceReader.ReadInt32(162372) Then
+                    strStkCode = DayHolder.Call(StringTable2.GetString(295765), RecordStore.Product.TaxNo)
                 Else
-                    If SlotHolder106.Call(RecordStore.Product.TaxNumber, String.Empty, ResourceReader.ReadInt32(162376) <> 0) = ResourceReader.ReadInt32(162380) And _
-                       If(SlotHolder106.Call(RecordStore.Product.Branch, String.Empty, ResourceReader.ReadInt32(162384) <> 0) = ResourceReader.ReadInt32(162388), 1, 0) = ResourceReader.ReadInt32(162392) Then
-                        strStkCode = DayHolder.Call(StringTable2.GetString(295797), RecordStore.Product.Branch)
+                    If SlotHolder106.Call(RecordStore.Product.TaxNo, String.Empty, ResourceReader.ReadInt32(162376) <> 0) = ResourceReader.ReadInt32(162380) And _
+                       If(SlotHolder106.Call(RecordStore.Product.BranchNo, String.Empty, ResourceReader.ReadInt32(162384) <> 0) = ResourceReader.ReadInt32(162388), 1, 0) = ResourceReader.ReadInt32(162392) Then
+                        strStkCode = DayHolder.Call(StringTable2.GetString(295797), RecordStore.Product.BranchNo)
                     End If
                 End If
             End If
@@ -155,7 +155,7 @@ Partial Public Class arInvBillA4
             If SlotHolder106.Call(SelfHolder042.Call(RecordStore.Product.Address3), StringTable2.GetString(109006), ResourceReader.ReadInt32(162464) <> 0) = ResourceReader.ReadInt32(162468) Then
                 strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(162472))
                 strParts(ResourceReader.ReadInt32(162476)) = String.Empty
-                strParts(ResourceReader.ReadInt32(162480)) = RecordStore.Product.Address
+                strParts(ResourceReader.ReadInt32(162480)) = RecordStore.Product.Address1
                 strParts(ResourceReader.ReadInt32(162484)) = StringTable2.GetString(69591)
                 strParts(ResourceReader.ReadInt32(162488)) = SelfHolder042.Call(RecordStore.Product.Address2)
                 strParts(ResourceReader.ReadInt32(162492)) = StringTable2.GetString(69588)
@@ -168,7 +168,7 @@ Partial Public Class arInvBillA4
             Else
                 strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(162516))
                 strParts(ResourceReader.ReadInt32(162520)) = String.Empty
-                strParts(ResourceReader.ReadInt32(162524)) = SelfHolder042.Call(RecordStore.Product.Address)
+                strParts(ResourceReader.ReadInt32(162524)) = SelfHolder042.Call(RecordStore.Product.Address1)
                 strParts(ResourceReader.ReadInt32(162528)) = StringTable2.GetString(69574)
                 strParts(ResourceReader.ReadInt32(162532)) = SelfHolder042.Call(RecordStore.Product.Address2)
                 strParts(ResourceReader.ReadInt32(162536)) = StringTable2.GetString(69581)
@@ -182,7 +182,7 @@ Partial Public Class arInvBillA4
         Else
             strParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(162560))
             strParts(ResourceReader.ReadInt32(162564)) = String.Empty
-            strParts(ResourceReader.ReadInt32(162568)) = RecordStore.Product.Address
+            strParts(ResourceReader.ReadInt32(162568)) = RecordStore.Product.Address1
             strParts(ResourceReader.ReadInt32(162572)) = StringTable2.GetString(69588)
             strParts(ResourceReader.ReadInt32(162576)) = SelfHolder042.Call(RecordStore.Product.Address2)
             strParts(ResourceReader.ReadInt32(162580)) = StringTable2.GetString(69588)
@@ -207,8 +207,8 @@ Partial Public Class arInvBillA4
         ProtectedSelfHolder040.Invoke(TextBox44, DayHolder.Call(String.Empty, RecordStore.Product.Email))
 
         ' fre is read once here, so every field below comes from the same
-        ' ReportContext.ActiveDocument.InvBillDetail form.
-        Dim fre As frmInvBillDetail = ReportContext.ActiveDocument.InvBillDetail
+        ' ReportContext.ActiveDocument.Parmeter form.
+        Dim fre As frmInvBillDetail = ReportContext.ActiveDocument.Parmeter
         ProtectedSelfHolder040.Invoke(txtShowNo, SelfHolder042.Call(Holder045.Invoke(fre.txtShowNo)))
         ' Label40 gets the same show number as txtShowNo. Its Holder009 flag is set further down
         ' from ChkCloseSale.
@@ -234,7 +234,7 @@ Partial Public Class arInvBillA4
         ' Both branches pass a flag for txtShowDayInv and Label37 to Holder009, so neither control
         ' keeps the flag from an earlier pass. The date text itself is written only when the box
         ' is checked.
-        If BoolConverter.Invoke(fre.DateInvBillCheck) Then
+        If BoolConverter.Invoke(fre.ChkDateInvoShow) Then
             ProtectedSelfHolder040.Invoke(txtShowDayInv, DayHolder.Call(String.Empty, InstanceHolder093.Call(InstanceHolder115.Invoke(fre.dtpInvoiceDIsp), _
                 CType(ResourceReader.ReadInt32(162644), DateFormat))))
             Holder009.Invoke(txtShowDayInv, ResourceReader.ReadInt32(162648) <> 0)
@@ -246,7 +246,7 @@ Partial Public Class arInvBillA4
 
         ' Only the unchecked branch passes txtDayMetInvDisshow to Holder009. The checked branch
         ' leaves that control as it is.
-        If BoolConverter.Invoke(fre.DateInvBillDueCheck) Then
+        If BoolConverter.Invoke(fre.ChkDateInvoShowMet) Then
             ProtectedSelfHolder040.Invoke(txtDayMetInvDis, DayHolder.Call(String.Empty, InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(fre.dtpInvoicesMetDisp)))), CType(ResourceReader.ReadInt32(162664), DateFormat))))
             Holder009.Invoke(txtDayMetInvDis, ResourceReader.ReadInt32(162668) <> 0)
         Else

@@ -27,12 +27,12 @@ Partial Public Class frmInvBillDetail
         Holder49.Invoke(l_cmdCommand, DatabaseModule.Connection)
         StatusBarHolder.Invoke(l_cmdCommand, DatabaseModule.SqlText)
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(l_cmdCommand)
-        l_lngRowIndex = KestrelHolder.Invoke(ItemsGrid)
+        l_lngRowIndex = KestrelHolder.Invoke(dgvBillDetail)
         InstanceHolder109.Invoke(DatabaseModule.Reader)
         If RavenHolder.Invoke(DatabaseModule.Reader) Then
             l_blnFound = ResourceReader.ReadInt32(49728) <> 0
-            For l_intRow = ResourceReader.ReadInt32(49732) To KestrelHolder.Invoke(ItemsGrid) - ResourceReader.ReadInt32(49736) Step ResourceReader.ReadInt32(49756)
-                If OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), l_intRow)), ResourceReader.ReadInt32(49740))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27322))), ResourceReader.ReadInt32(49744) <> 0) Then
+            For l_intRow = ResourceReader.ReadInt32(49732) To KestrelHolder.Invoke(dgvBillDetail) - ResourceReader.ReadInt32(49736) Step ResourceReader.ReadInt32(49756)
+                If OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), l_intRow)), ResourceReader.ReadInt32(49740))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27322))), ResourceReader.ReadInt32(49744) <> 0) Then
                     CalculateBillTotals()
                     l_blnFound = ResourceReader.ReadInt32(49748) <> 0
                     SaveBillDetail = ResourceReader.ReadInt32(49752) <> 0
@@ -40,7 +40,7 @@ Partial Public Class frmInvBillDetail
                 End If
             Next
             If If(l_blnFound, 1, 0) = ResourceReader.ReadInt32(49760) Then
-                If AppFlags.IsQuietMode AndAlso If(KestrelHolder.Invoke(ItemsGrid) < ResourceReader.ReadInt32(49764), 1, 0) = ResourceReader.ReadInt32(49768) Then
+                If AppFlags.IsQuietMode AndAlso If(KestrelHolder.Invoke(dgvBillDetail) < ResourceReader.ReadInt32(49764), 1, 0) = ResourceReader.ReadInt32(49768) Then
                     SelfHolder112.Execute(StringTable2.GetString(92373), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(49772), MessageBoxButtons), CType(ResourceReader.ReadInt32(49776), MessageBoxIcon))
                     ReaderCloser.Invoke(DatabaseModule.Reader)
                     SlotHolder062.Invoke(l_cmdCommand)
@@ -49,19 +49,19 @@ Partial Public Class frmInvBillDetail
                     SaveBillDetail = ResourceReader.ReadInt32(49780) <> 0
                     Exit Function
                 End If
-                Dim l_rowCollection As DataGridViewRowCollection = Holder41.Invoke(ItemsGrid)
+                Dim l_rowCollection As DataGridViewRowCollection = Holder41.Invoke(dgvBillDetail)
                 l_objValues = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(49784))
                 l_objValues(ResourceReader.ReadInt32(49788)) = l_lngRowIndex
                 ProtectedSelfHolder130.Invoke(l_rowCollection, l_objValues)
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49792)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27322))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49796)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(17092))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49800)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(17178))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49804)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27452))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49808)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85210))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49812)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49816)), StringTable2.GetString(10638))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49820)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(ItemsGrid), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49824)), LedgerHolder.Execute(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85332))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49792)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27322))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49796)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(17092))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49800)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(17178))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49804)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27452))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49808)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85210))))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49812)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49816)), StringTable2.GetString(10638))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49820)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
+                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49824)), LedgerHolder.Execute(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85332))))
                 CalculateBillTotals()
                 SaveBillDetail = ResourceReader.ReadInt32(49828) <> 0
             End If

@@ -13,7 +13,7 @@ Partial Public Class frmInvBillDetail
 
     Private Sub OnSaveBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
 
-        If Val(txtBillNumber.Text) > 730000 Then
+        If Val(txtBillNO1.Text) > 730000 Then
 
         ElseIf (txtCustomerName1.Text = "" Or IsNothing(txtCustomerName1.Text) Or Len(txtCustomerName1.Text) = 0) Then
             MessageBox.Show("Select Party Correctly", "Billing", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -21,20 +21,20 @@ Partial Public Class frmInvBillDetail
         ElseIf (txtCustomerName2.Text = "" Or IsNothing(txtCustomerName2.Text) Or Len(txtCustomerName2.Text) = 0) Then
             MessageBox.Show("Select Consigner/Consignee correctly", "Billing", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cmbPartyName2.Focus()
-        ElseIf txtBillNumber.TextLength = 0 Then
+        ElseIf txtBillNO1.TextLength = 0 Then
             MessageBox.Show("Select Party correctly", "Billing", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cmbBillType.Focus()
         Else
             Try
-                RemarksTextBox.Text = Replace(Trim(RemarksTextBox.Text), "", "")
+                txtRemarks.Text = Replace(Trim(txtRemarks.Text), "", "")
                 ' A blank copies field or the first print type gives a single report. Anything
                 ' else builds an original plus a copy.
                 If (Trim(txtCopies.Text) = "" Or cmbPrintType.SelectedIndex = 0) Then
                     Dim DD As arInvBillA4
                     DD = New arInvBillA4
                     DD.Run()
-                    ReportViewer.Document = DD.Document
-                    ReportViewer.ReportViewer.Zoom = 1.0F
+                    arvBill.Document = DD.Document
+                    arvBill.ReportViewer.Zoom = 1.0F
                 Else
                     Dim DDOriginal As arInvBillA4
                     DDOriginal = New arInvBillA4
@@ -46,8 +46,8 @@ Partial Public Class frmInvBillDetail
                     ' page. With one-page reports the preview is original then copy. With a
                     ' two-page original, the copy's page lands between its pages.
                     DDOriginal.Document.Pages.Insert(1, DDCopy.Document.Pages(0))
-                    ReportViewer.Document = DDOriginal.Document
-                    ReportViewer.ReportViewer.Zoom = 1.0F
+                    arvBill.Document = DDOriginal.Document
+                    arvBill.ReportViewer.Zoom = 1.0F
                 End If
 
             Catch ex As Exception
@@ -58,7 +58,7 @@ Partial Public Class frmInvBillDetail
                 End If
             End Try
             ' The preview tab opens even when building the report failed.
-            MainTabControl.SelectedTab = DetailsTab
+            tabBill.SelectedTab = tabPreview
         End If
 
     End Sub
@@ -70,7 +70,7 @@ Partial Public Class frmInvBillDetail
         ElseIf (txtCustomerName2.Text = "" Or IsNothing(txtCustomerName2.Text) Or Len(txtCustomerName2.Text) = 0) Then
             MessageBox.Show("Select Consigner/Consignee correctly", "Billing", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cmbPartyName2.Focus()
-        ElseIf txtBillNumber.TextLength = 0 Then
+        ElseIf txtBillNO1.TextLength = 0 Then
             MessageBox.Show("Select Party correctly", "Billing", MessageBoxButtons.OK, MessageBoxIcon.Information)
             cmbBillType.Focus()
         Else
@@ -85,7 +85,7 @@ Partial Public Class frmInvBillDetail
             If UCase(txtCustomerName1.Text) <> UCase(txtCustomerName1.Tag) Then
                 ' Single quotes are doubled so the name can sit inside a SQL string literal.
                 DatabaseModule.SqlText = "" & Replace(Trim(txtCustomerName1.Text), "'", "''") & ""
-                If _database.RecordCount(DatabaseModule.SqlText) > 0 Then
+                If _database.ExecuteCount(DatabaseModule.SqlText) > 0 Then
                     ' An existing name is accepted only when party updating is enabled and ticked.
                     ' Otherwise the rebuild is abandoned.
                     If chkUpdateParty.Enabled AndAlso chkUpdateParty.Checked Then
@@ -98,8 +98,8 @@ Partial Public Class frmInvBillDetail
                 End If
             End If
 
-            Call LoadBillDetails()
-            MainTabControl.SelectedTab = DetailsTab
+            Call BuildBillDetail()
+            tabBill.SelectedTab = tabPreview
             ' This reuses the preview path, which repeats the same entry checks.
             Call OnSaveBill_Click(sender, e)
         End If

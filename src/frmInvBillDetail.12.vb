@@ -18,7 +18,7 @@ Partial Public Class frmInvBillDetail
 
 #End Region
 
-#Region "==================== ItemsGrid Grid ===================="
+#Region "==================== grvInvBillDet Grid ===================="
 
     Private Sub HandleGridCellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellContentClick
     End Sub
@@ -30,31 +30,31 @@ Partial Public Class frmInvBillDetail
             Case 0
                 ' The picker is hosted inside the grid because GetCellDisplayRectangle returns
                 ' coordinates relative to the grid, so Location below lines up with the cell.
-                ItemsGrid.Controls.Add(_cellDatePicker)
-                _cellDatePicker.Format = CType(ResourceReader.ReadInt32(50748), DateTimePickerFormat)
+                grvInvBillDet.Controls.Add(_billDatePicker)
+                _billDatePicker.Format = CType(ResourceReader.ReadInt32(50748), DateTimePickerFormat)
                 ' The rectangle is empty when the cell is scrolled out of view, which would give
                 ' the picker zero size.
-                myRect = ItemsGrid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, ResourceReader.ReadInt32(50752) <> 0)
-                With _cellDatePicker
+                myRect = grvInvBillDet.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, ResourceReader.ReadInt32(50752) <> 0)
+                With _billDatePicker
                     .Size = New Size(myRect.Width, myRect.Height)
                 End With
-                _cellDatePicker.Font = New Font(StringTable2.GetString(538), ResourceReader.ReadSingle(50756))
-                With _cellDatePicker
+                _billDatePicker.Font = New Font(StringTable2.GetString(538), ResourceReader.ReadSingle(50756))
+                With _billDatePicker
                     .Location = New Point(myRect.X, myRect.Y)
                 End With
                 ' CDate throws if the current cell holds a value that cannot be converted to a
                 ' date, so the picker only opens over cells already holding one.
-                _cellDatePicker.Value = CDate(ItemsGrid.CurrentCell.Value)
-                _cellDatePicker.Visible = ResourceReader.ReadInt32(50760) <> 0
+                _billDatePicker.Value = CDate(grvInvBillDet.CurrentCell.Value)
+                _billDatePicker.Visible = ResourceReader.ReadInt32(50760) <> 0
                 ' Handlers are removed before being added because this runs on every click.
                 ' Without the removal, each click would attach another copy, and one date change
                 ' would write the cell several times.
-                RemoveHandler _cellDatePicker.ValueChanged, AddressOf OnDatePickerChanged
-                RemoveHandler _cellDatePicker.PreviewKeyDown, AddressOf OnDatePickerPreviewKeyDown
-                AddHandler _cellDatePicker.ValueChanged, AddressOf OnDatePickerChanged
-                AddHandler _cellDatePicker.PreviewKeyDown, AddressOf OnDatePickerPreviewKeyDown
+                RemoveHandler _billDatePicker.ValueChanged, AddressOf OnDatePickerChanged
+                RemoveHandler _billDatePicker.PreviewKeyDown, AddressOf OnDatePickerPreviewKeyDown
+                AddHandler _billDatePicker.ValueChanged, AddressOf OnDatePickerChanged
+                AddHandler _billDatePicker.PreviewKeyDown, AddressOf OnDatePickerPreviewKeyDown
             Case 5
-                Me.ApplyEntryText(ItemsGrid.Columns(e.ColumnIndex).Name)
+                Me.ApplyEntryText(grvInvBillDet.Columns(e.ColumnIndex).Name)
                 Call cmbBillDetCus.Focus()
         End Select
     End Sub
@@ -62,7 +62,7 @@ Partial Public Class frmInvBillDetail
     Private Sub OnDatePickerChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The cell receives a formatted string rather than a Date, and it is rewritten on every
         ' ValueChanged while the user moves through dates.
-        ItemsGrid.CurrentCell.Value = Format(_cellDatePicker.Value, StringTable2.GetString(22572))
+        grvInvBillDet.CurrentCell.Value = Format(_billDatePicker.Value, StringTable2.GetString(22572))
     End Sub
 
     Private Sub OnDatePickerPreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs)
@@ -76,23 +76,23 @@ Partial Public Class frmInvBillDetail
         ' case-insensitive when true.
         If String.Compare(pText, StringTable2.GetString(9452), ResourceReader.ReadInt32(50768) <> 0) = ResourceReader.ReadInt32(50772) Then
             ' Totals are recalculated after the removal so they no longer include the removed row.
-            ItemsGrid.Rows.Remove(ItemsGrid.CurrentRow)
+            grvInvBillDet.Rows.Remove(grvInvBillDet.CurrentRow)
             CalculateBillTotals()
         End If
         Call cmbBillDetCus.Focus()
     End Sub
 
     Private Sub OnGridCellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellEnter
-        _cellDatePicker.Visible = ResourceReader.ReadInt32(50776) <> 0
+        _billDatePicker.Visible = ResourceReader.ReadInt32(50776) <> 0
     End Sub
 
     Private Sub HandleGridCellValueCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellEndEdit
         Dim colIndex As Integer = e.ColumnIndex
         If colIndex = ResourceReader.ReadInt32(50780) Then
-            If ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50784)).Value > ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50788)).Value Then ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50796)).Value = ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50800)).Value
+            If grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50784)).Value > grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50788)).Value Then grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50796)).Value = grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50800)).Value
             ' Cell values are Objects here, so the comparison above and this product are
             ' late-bound. Totals are recalculated only after this derived cell is written.
-            ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50804)).Value = ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50808)).Value * ItemsGrid.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50812)).Value
+            grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50804)).Value = grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50808)).Value * grvInvBillDet.Rows(e.RowIndex).Cells(ResourceReader.ReadInt32(50812)).Value
             CalculateBillTotals()
         End If
     End Sub
@@ -106,9 +106,9 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub SaveGridLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles BillDatePicker.ValueChanged, DueDatePicker.ValueChanged
+    Private Sub SaveGridLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpBillDate.ValueChanged, DueDatePicker.ValueChanged
         ' CDate throws if either date text cannot be parsed. The same calculation runs on exit.
-        txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(BillDatePicker.Text), CDate(DueDatePicker.Text))
+        txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(dtlBillDate.Text), CDate(dtlBillDueDate.Text))
     End Sub
 
     Private Sub OnGridKeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ItemsGrid.KeyUp
@@ -119,7 +119,7 @@ Partial Public Class frmInvBillDetail
     End Sub
 
     Private Sub SaveGridLayoutOnExit(ByVal sender As Object, ByVal e As System.EventArgs) Handles DueDatePicker.Leave
-        txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(BillDatePicker.Text), CDate(DueDatePicker.Text))
+        txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(dtlBillDate.Text), CDate(dtlBillDueDate.Text))
     End Sub
 
 #End Region

@@ -128,7 +128,7 @@ Partial Public Class frmInvBillDetail
 
     Private Sub SyncSelectionState(sender As Object, e As EventArgs) Handles ItemComboBox.SelectedIndexChanged
         ' The insert button shows only while the first entry (index 0) is selected.
-        If ItemComboBox.SelectedIndex = CDec(vbFalse) Then
+        If cmbItemNo.SelectedIndex = CDec(vbFalse) Then
             btnInsertNewItem.Visible = CBool(vbTrue)
         Else
             btnInsertNewItem.Visible = CBool(vbFalse)
@@ -150,7 +150,7 @@ Partial Public Class frmInvBillDetail
         ' AllowNew is set to True whether or not anything was saved.
         AppFlags.AllowNew = CBool(vbTrue)
         DatabaseModule.UserName = ""
-        Dim focused As Boolean = Me.CustomerComboBox.Focus()
+        Dim focused As Boolean = Me.cmbCustomerNumber.Focus()
     End Sub
 
     Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles txtAgent.KeyDown
@@ -161,12 +161,12 @@ Partial Public Class frmInvBillDetail
     End Sub
 
     Private Sub MoveGridRowUp(sender As Object, e As EventArgs) Handles MoveUpButton.Click
-        If Me.ItemsGrid.RowCount = 0 Then
+        If Me.DataGridView1.RowCount = 0 Then
             Exit Sub
         End If
 
         Try
-            With Me.ItemsGrid
+            With Me.DataGridView1
                 ' Only the row of the first selected cell moves, even when several cells are
                 ' selected.
                 Dim i As Integer = .SelectedCells(0).RowIndex
@@ -193,12 +193,12 @@ Partial Public Class frmInvBillDetail
     End Sub
 
     Private Sub MoveGridRowDown(sender As Object, e As EventArgs) Handles MoveDownButton.Click
-        If Me.ItemsGrid.RowCount = 0 Then
+        If Me.DataGridView1.RowCount = 0 Then
             Exit Sub
         End If
 
         Try
-            With Me.ItemsGrid
+            With Me.DataGridView1
                 Dim i As Integer = .SelectedCells(0).RowIndex
 
                 ' The last row has nowhere lower to go.
@@ -221,7 +221,7 @@ Partial Public Class frmInvBillDetail
 
     Private Sub OnTabSelectionChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs) Handles MainTabControl.SelectedTabChanged
         ' Any tab index other than 0, 1 or 2 leaves both buttons as they were.
-        Select Case MainTabControl.SelectedTabIndex
+        Select Case SuperTabControl1.SelectedTabIndex
             Case 0
                 Me.btnSaveItem.Visible = CBool(vbTrue)
                 Me.btnDeleteItem.Visible = CBool(vbTrue)

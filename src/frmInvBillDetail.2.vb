@@ -23,8 +23,8 @@ Partial Public Class frmInvBillDetail
 
 		Dim AutoCompleteAccounts As AutoCompleteStringCollection
 		Dim Tips As New ToolTip()
-		Tips.SetToolTip(SaveButton, "")
-		Tips.SetToolTip(CancelButton, "")
+		Tips.SetToolTip(BtnAccept, "")
+		Tips.SetToolTip(BtnCancel, "")
 
 		' The flag is read once at load, and the delete button is shown only when data was
 		' already loaded.
@@ -32,12 +32,12 @@ Partial Public Class frmInvBillDetail
 		If _featureEnabled Then
 			BtnDelete.Visible = True
 			BtnDelete.Enabled = True
-			SaveButton.Enabled = True
+			BtnSave.Enabled = True
 		Else
 			With My.Forms.frmInvBillMain
 				' The main list must have a focused row whose first column converts to a Long;
 				' otherwise the conversion throws and the load stops here.
-				_loadedMarker = CLng(.gridViewBillDetails.GetRowCellValue(.gridViewBillDetails.FocusedRowHandle, .gridViewBillDetails.Columns(0)).ToString())
+				_loadedMarker = CLng(.IcodgvData.GetRowCellValue(.IcodgvData.FocusedRowHandle, .IcodgvData.Columns(0)).ToString())
 			End With
 			Me.Refresh()
 			BtnDelete.Visible = False
@@ -78,8 +78,8 @@ Partial Public Class frmInvBillDetail
 	Private Sub SetupToolbarButtons()
 		' Index 2 is removed twice because the first removal shifts the next item down, so
 		' this drops the items originally at positions 2 and 3.
-		ReportViewer.Toolbar.ToolStrip.Items.RemoveAt(2)
-		ReportViewer.Toolbar.ToolStrip.Items.RemoveAt(2)
+		ArViewer.Toolbar.ToolStrip.Items.RemoveAt(2)
+		ArViewer.Toolbar.ToolStrip.Items.RemoveAt(2)
 
 		Dim PdfButton As New ToolStripButton("")
 		Dim ExcelButton As ToolStripButton
@@ -87,11 +87,11 @@ Partial Public Class frmInvBillDetail
 
 		' Without the image file the button is still added, just without an image.
 		If File.Exists(DatabaseModule.MessageText & "") Then PdfButton.Image = Image.FromFile(DatabaseModule.MessageText & "")
-		ReportViewer.Toolbar.ToolStrip.Items.Add(PdfButton)
+		ArViewer.Toolbar.ToolStrip.Items.Add(PdfButton)
 		AddHandler PdfButton.Click, AddressOf OnExportPdfClick
 
 		ExcelButton = New ToolStripButton("")
-		ReportViewer.Toolbar.ToolStrip.Items.Add(ExcelButton)
+		ArViewer.Toolbar.ToolStrip.Items.Add(ExcelButton)
 		If File.Exists(DatabaseModule.MessageText & "") Then ExcelButton.Image = Image.FromFile(DatabaseModule.MessageText & "")
 		' In quiet mode the Excel button is hidden, but its click handler is still attached.
 		If AppFlags.IsQuietMode = True Then
@@ -101,7 +101,7 @@ Partial Public Class frmInvBillDetail
 		End If
 		AddHandler ExcelButton.Click, AddressOf OnExportExcelClick
 
-		ViewerControl = ReportViewer
+		ViewerControl = ArViewer
 		With ViewerControl
 			.TableOfContents.Visible = False
 		End With
@@ -111,7 +111,7 @@ Partial Public Class frmInvBillDetail
 		Dim SaveDialog As SaveFileDialog
 		Dim Pdf As PdfExport
 		' With no detail rows the export does nothing and shows no message.
-		If ItemsGrid.RowCount = 0 Then
+		If GvDetail.RowCount = 0 Then
 		Else
 			Try
 				Pdf = New PdfExport()
@@ -124,7 +124,7 @@ Partial Public Class frmInvBillDetail
 					.RestoreDirectory = True
 				End With
 				If SaveDialog.ShowDialog() = DialogResult.OK Then
-					Pdf.Export(ReportViewer.Document, SaveDialog.FileName)
+					Pdf.Export(ArViewer.Document, SaveDialog.FileName)
 					' The saved file opens in the program associated with its type; a failure
 					' there is reported by the handler below.
 					Process.Start(SaveDialog.FileName)
@@ -140,7 +140,7 @@ Partial Public Class frmInvBillDetail
 		Dim Pdf As PdfExport
 		Dim Xls As XlsExport
 		Dim XlsSpare As XlsExport
-		If ItemsGrid.RowCount = 0 Then
+		If GvDetail.RowCount = 0 Then
 		Else
 			Try
 				Pdf = New PdfExport()
@@ -155,7 +155,7 @@ Partial Public Class frmInvBillDetail
 				If SaveDialog.ShowDialog() = DialogResult.OK Then
 					XlsSpare = New XlsExport()
 					Xls = New XlsExport()
-					Xls.Export(ReportViewer.Document, SaveDialog.FileName)
+					Xls.Export(ArViewer.Document, SaveDialog.FileName)
 					Process.Start(SaveDialog.FileName)
 				End If
 			Catch ex As Exception

@@ -4,21 +4,6 @@ Partial Public Class frmInvBillDetail
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The bill's invoice transaction type (Queries.InvTransType); 0 while none is set.
-    ''' </summary>
-    Friend InvoiceTypeID As Integer
-
-    ''' <summary>
-    ''' Fills the bill type lists with the kinds that SetPropertiesToUI looks up.
-    ''' </summary>
-    Private Sub LoadListOfValues()
-        ddlInwardOutward.Items.Clear()
-        ddlInwardOutward.Items.AddRange(New Object() {"Inward", "Outward", "Purchase Order", "Sales & Total Order"})
-        ddlRefBillType.Items.Clear()
-        ddlRefBillType.Items.AddRange(New Object() {"Purchase Order", "Sales & Total Order"})
-    End Sub
-
-    ''' <summary>
     ''' Resets the screen for a new bill. Each lookup box's Tag holds its record id, and the account
     ''' box gets the stored default id.
     ''' </summary>
@@ -49,25 +34,25 @@ Partial Public Class frmInvBillDetail
         txtAgent.Tag = 0
         txtAccount.Tag = 0
 
-        txtBillNumber.Text = ""
+        txtBillNo.Text = ""
         txtRefBillNo.Text = ""
 
-        BillDatePicker.Value = Today
-        DueDatePicker.Value = Today
+        dtpBillDate.Value = Today
+        dtpDueDate.Value = Today
         dtpRefBillDate.Value = Today
 
-        txtDueDays.Text = StringDateHelpers.FormatDayDifference(BillDatePicker.Value, DueDatePicker.Value)
+        txtDueDays.Text = StringDateHelpers.FormatDayDifference(dtpBillDate.Value, dtpDueDate.Value)
 
         ' An empty stored remark leaves the remark box blank.
-        If RecordStore.Product.Remarks <> "" Then
-            RemarksTextBox.Text = RecordStore.Product.Remarks
+        If RecordStore.Product.DefaultRemarks <> "" Then
+            txtRemarks.Text = RecordStore.Product.DefaultRemarks
         Else
-            RemarksTextBox.Text = ""
+            txtRemarks.Text = ""
         End If
 
         Dim dtmToday As Date = Today
         ' The due date is today plus DefaultDueDays, so 30 gives a date 30 days ahead.
-        DueDatePicker.Value = dtmToday.AddDays(RecordStore.Product.DefaultDueDays)
+        dtpDueDate.Value = dtmToday.AddDays(RecordStore.Product.DefaultDueDays)
 
         txtAccount.Text = DatabaseModule.GetRecordText(RecordStore.Product.DefaultAccountId)
         txtAccount.Tag = RecordStore.Product.DefaultAccountId

@@ -13,7 +13,7 @@ Partial Class frmInvBillDetail
         Dim clmnBillAmt, clmnPaidAmt, clmnBalAmt As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
         Dim clmnStock As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn
 
-        With Me.ItemsGrid
+        With Me.dgvInvBillDetl
             .AllowUserToAddRows = False
             .AllowUserToDeleteRows = False
             .AllowUserToResizeColumns = False
@@ -58,7 +58,7 @@ Partial Class frmInvBillDetail
         ' The array order fixes each column's index: the item code is index 0 and Select is index
         ' 10. Any code that reads cells by index depends on this order. The properties are set
         ' after the columns are added.
-        Me.ItemsGrid.Columns.AddRange(New DataGridViewColumn() {clmnpkgcd, clmnpkgnm, clmnBillDate, clmnDueDate, clmnPaidDate, clmnPaid, clmnBillAmt, clmnPaidAmt, clmnBalAmt, clmnStock, clmnCheked})
+        Me.dgvInvBillDetl.Columns.AddRange(New DataGridViewColumn() {clmnpkgcd, clmnpkgnm, clmnBillDate, clmnDueDate, clmnPaidDate, clmnPaid, clmnBillAmt, clmnPaidAmt, clmnBalAmt, clmnStock, clmnCheked})
 
         'clmnpkgcd
         With clmnpkgcd

@@ -14,7 +14,7 @@ Partial Public Class frmInvBillDetail
         Dim iRow As Integer
         Dim strAddress1 As String, strAddress2 As String, strAddress4 As String, strAddress3 As String
 
-        DatabaseModule.SqlText = StringTable2.GetString(85357) & CStr(_loadedMarker) & StringTable2.GetString(17016) & CStr(RecordStore.Defaults.MasterCompanyId) & StringTable2.GetString(87719)
+        DatabaseModule.SqlText = StringTable2.GetString(85357) & CStr(_loadedMarker) & StringTable2.GetString(17016) & CStr(RecordStore.Defaults.CurrentId) & StringTable2.GetString(87719)
 
         Try
             Dim dt As DataTable
@@ -89,10 +89,10 @@ Partial Public Class frmInvBillDetail
 
             txtPhone.Text = "" & dt.Rows(0).Item(StringTable2.GetString(53590))
             txtMobile.Text = "" & dt.Rows(0).Item(StringTable2.GetString(53609))
-            BillDatePicker.Value = dt.Rows(0).Item(StringTable2.GetString(87861))
-            DueDatePicker.Value = dt.Rows(0).Item(StringTable2.GetString(87884))
+            dtpBillDate.Value = dt.Rows(0).Item(StringTable2.GetString(87861))
+            dtpDueDate.Value = dt.Rows(0).Item(StringTable2.GetString(87884))
             ' Both dates must be set before the day difference is derived from them.
-            txtDays.Text = StringDateHelpers.FormatDayDifference(BillDatePicker.Value, DueDatePicker.Value)
+            txtDays.Text = StringDateHelpers.FormatDayDifference(dtpBillDate.Value, dtpDueDate.Value)
             ' The payment date is set only for paid bills. Otherwise the picker keeps whatever
             ' value it already had.
             If CBool(dt.Rows(0).Item(StringTable2.GetString(55459))) Then dtpPaymentDate.Value = dt.Rows(0).Item(StringTable2.GetString(85210))
@@ -107,8 +107,8 @@ Partial Public Class frmInvBillDetail
             txtDetail2.Text = "" & CStr(dt.Rows(0).Item(StringTable2.GetString(54650)))
             cmbMode.SelectedIndex = CInt(CDbl(dt.Rows(0).Item(StringTable2.GetString(87936))) - ResourceReader.ReadDouble(48560))
 
-            If CBool(dt.Rows(0).Item(StringTable2.GetString(55459))) Then PaidCheckBox.Checked = True Else PaidCheckBox.Checked = False
-            NoteTextBox.Text = dt.Rows(0).Item(StringTable2.GetString(17276))
+            If CBool(dt.Rows(0).Item(StringTable2.GetString(55459))) Then chkPaid.Checked = True Else chkPaid.Checked = False
+            txtNote.Text = dt.Rows(0).Item(StringTable2.GetString(17276))
             If CBool(dt.Rows(0).Item(StringTable2.GetString(17289))) Then chkOption1.Checked = True Else chkOption1.Checked = False
             If CBool(dt.Rows(0).Item(StringTable2.GetString(87963))) Then chkOption2.Checked = True Else chkOption2.Checked = False
             If CBool(dt.Rows(0).Item(StringTable2.GetString(87980))) Then chkOption3.Checked = True Else chkOption3.Checked = False
@@ -129,15 +129,15 @@ Partial Public Class frmInvBillDetail
             End Using
 
             ' The grid is cleared first so that loading again does not append to the old lines.
-            ItemsGrid.Rows.Clear()
+            dgvBillDetails.Rows.Clear()
             dtr = DatabaseModule.Table.CreateDataReader()
             iRow = 0
             If dtr.HasRows Then
                 ' Adding zero rows would throw, so rows are added only when the table has some.
                 ' The reader then fills them by position in table order.
-                ItemsGrid.Rows.Add(DatabaseModule.Table.Rows.Count)
+                dgvBillDetails.Rows.Add(DatabaseModule.Table.Rows.Count)
                 While dtr.Read()
-                    With ItemsGrid
+                    With dgvBillDetails
                         .Rows(iRow).Cells(0).Value = dtr(StringTable2.GetString(89172))
                         .Rows(iRow).Cells(1).Value = dtr(StringTable2.GetString(17092))
                         .Rows(iRow).Cells(2).Value = dtr(StringTable2.GetString(17178))

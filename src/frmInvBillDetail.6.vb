@@ -3,25 +3,17 @@ Imports Support
 Partial Public Class frmInvBillDetail
     Inherits Form
 
-    ''' <summary>
-    ''' The bill-line grid's amount columns whose values the totals add: the bill amount, the paid
-    ''' amount and the balance (see InitializeBillDetailGrid).
-    ''' </summary>
-    Private Const gTotalBill As Integer = 6
-    Private Const gTotalVat As Integer = 7
-    Private Const gTotalWith As Integer = 8
-
     Private Sub CalculateBillTotals()
         Dim i As Integer
         Dim totalBill As Double = 0
         Dim totalVat As Double = 0
         Dim totalwith As Double = 0
-        For i = 0 To ItemsGrid.RowCount() - 1
+        For i = 0 To grdData.RowCount() - 1
             ' Each running total is rounded to two decimals after every row, so float drift cannot
             ' build up: 0.1 + 0.2 gives 0.3, not 0.30000000000000004.
-            totalBill = CDbl(Format(totalBill + CDbl(ItemsGrid.Rows(i).Cells(gTotalBill).Value), "0.00"))
-            totalVat = CDbl(Format(totalVat + CDbl(ItemsGrid.Rows(i).Cells(gTotalVat).Value), "0.00"))
-            totalwith = CDbl(Format(totalwith + CDbl(ItemsGrid.Rows(i).Cells(gTotalWith).Value), "0.00"))
+            totalBill = CDbl(Format(totalBill + CDbl(grdData.Rows(i).Cells(gTotalBill).Value), "0.00"))
+            totalVat = CDbl(Format(totalVat + CDbl(grdData.Rows(i).Cells(gTotalVat).Value), "0.00"))
+            totalwith = CDbl(Format(totalwith + CDbl(grdData.Rows(i).Cells(gTotalWith).Value), "0.00"))
         Next
 
         txtTotalBill.Text = Format(totalBill, "0.00")

@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmInvBillDetail
     Inherits System.Windows.Forms.Form
 
-    Private _database As New clsDataBase
+    Private _database As clsDataBase
 
     ''' <summary>
     ''' Loads the detail rows selected by the given SQL fragment into txtNum. With no argument, only
@@ -64,7 +64,7 @@ Partial Public Class frmInvBillDetail
     Private Sub RefreshBillTotals()
         ' DatabaseModule.SqlText is shared state. Every later query in this method replaces it, so
         ' each query must be run before the next assignment.
-        DatabaseModule.SqlText = DayHolder.Run(StringTable2.GetString(18980), SelfHolder007.Run(RecordStore.Defaults.CompanyId))
+        DatabaseModule.SqlText = DayHolder.Run(StringTable2.GetString(18980), SelfHolder007.Run(RecordStore.Defaults.Key))
         Dim lengthValue As Byte
         Dim secondPart As String
         Dim useDate As Boolean

@@ -4,6 +4,8 @@ Partial Class frmInvBillDetail
     Public Sub New()
         ' This call is required by the designer.
         InitializeComponent()
+        ' The window's queries run through its own clsDataBase.
+        _database = New clsDataBase()
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -17,7 +19,7 @@ Partial Class frmInvBillDetail
         Me.DetailPanel = New System.Windows.Forms.Panel()
         Me.FooterPanel = New System.Windows.Forms.Panel()
         Me.ItemsGrid = New DevComponents.DotNetBar.Controls.DataGridViewX()
-        Me._cellDatePicker = New System.Windows.Forms.DateTimePicker()
+        Me.BillDatePicker = New System.Windows.Forms.DateTimePicker()
         Me.txtBillNumber = New System.Windows.Forms.TextBox()
         Me.txtParty = New System.Windows.Forms.TextBox()
         Me.txtAccount = New System.Windows.Forms.TextBox()
@@ -96,7 +98,7 @@ Partial Class frmInvBillDetail
         Me.cboFontSize = New System.Windows.Forms.ComboBox()
         Me.ItemComboBox = New System.Windows.Forms.ComboBox()
         Me.CustomerComboBox = New System.Windows.Forms.ComboBox()
-        Me.BillDatePicker = New System.Windows.Forms.DateTimePicker()
+        Me.dtpBillDate = New System.Windows.Forms.DateTimePicker()
         Me.DueDatePicker = New System.Windows.Forms.DateTimePicker()
         Me.dtpRefBillDate = New System.Windows.Forms.DateTimePicker()
         Me.dtpPaymentDate = New System.Windows.Forms.DateTimePicker()
@@ -281,7 +283,7 @@ Partial Class frmInvBillDetail
         Me.DetailPanel.Controls.Add(Me.cboFontSize)
         Me.DetailPanel.Controls.Add(Me.ItemComboBox)
         Me.DetailPanel.Controls.Add(Me.CustomerComboBox)
-        Me.DetailPanel.Controls.Add(Me.BillDatePicker)
+        Me.DetailPanel.Controls.Add(Me.dtpBillDate)
         Me.DetailPanel.Controls.Add(Me.DueDatePicker)
         Me.DetailPanel.Controls.Add(Me.dtpRefBillDate)
         Me.DetailPanel.Controls.Add(Me.dtpPaymentDate)
@@ -875,13 +877,13 @@ Partial Class frmInvBillDetail
         Me.CustomerComboBox.Size = New System.Drawing.Size(150, 24)
         Me.CustomerComboBox.TabIndex = 77
         '
-        'BillDatePicker
+        'dtpBillDate
         '
-        Me.BillDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.BillDatePicker.Location = New System.Drawing.Point(8, 370)
-        Me.BillDatePicker.Name = "BillDatePicker"
-        Me.BillDatePicker.Size = New System.Drawing.Size(150, 24)
-        Me.BillDatePicker.TabIndex = 78
+        Me.dtpBillDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpBillDate.Location = New System.Drawing.Point(8, 370)
+        Me.dtpBillDate.Name = "dtpBillDate"
+        Me.dtpBillDate.Size = New System.Drawing.Size(150, 24)
+        Me.dtpBillDate.TabIndex = 78
         '
         'DueDatePicker
         '
@@ -1254,10 +1256,10 @@ Partial Class frmInvBillDetail
         Me.ItemsGrid.Name = "ItemsGrid"
         Me.ItemsGrid.TabIndex = 1
         '
-        '_cellDatePicker
+        'BillDatePicker
         '
-        Me._cellDatePicker.Name = "_cellDatePicker"
-        Me._cellDatePicker.Visible = False
+        Me.BillDatePicker.Name = "BillDatePicker"
+        Me.BillDatePicker.Visible = False
         '
         'frmInvBillDetail
         '
@@ -1380,7 +1382,7 @@ Partial Class frmInvBillDetail
     Friend WithEvents btnInsertNewItem As System.Windows.Forms.Button
     Friend WithEvents btnSaveItem As System.Windows.Forms.Button
     Friend WithEvents btnDeleteItem As System.Windows.Forms.Button
-    Private _cellDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpBillDate As System.Windows.Forms.DateTimePicker
 
     ''' <summary>
     ''' A text box that tells whether it holds a value: IsNull when nothing is typed, IsNullOrEmpty

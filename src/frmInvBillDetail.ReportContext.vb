@@ -9,6 +9,15 @@ Partial Friend NotInheritable Class ReportContext
                 Return Global.BelriRia.My.MyProject.Forms.frmInvBillDetail
             End Get
         End Property
+
+        ''' <summary>
+        ''' The invoice bill window under the name the bill report's header reads it by.
+        ''' </summary>
+        Friend ReadOnly Property Parmeter As Global.BelriRia.frmInvBillDetail
+            Get
+                Return InvBillDetail
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

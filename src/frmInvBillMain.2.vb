@@ -13,7 +13,7 @@ Partial Public Class frmInvBillMain
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If DatabaseModule.IsUpdating Then
             ' The grid is rebuilt only while IsUpdating is set.
-            Me.gridBillDetails.DataSource = Me.BuildInvoiceTable(False, DatabaseModule.LongValue)
+            Me.InvoiceGrid.DataSource = Me.BuildInvoiceTable(False, DatabaseModule.LongValue)
             Me.ConfigureGridColumns()
             Me.Refresh()
         End If
@@ -38,7 +38,7 @@ Partial Public Class frmInvBillMain
         ElseIf key = Keys.Subtract Then
             Me.OnProcessBills(sender, e)
         ElseIf key = Keys.Divide Then
-            Me.OnSaveClick(sender, e)
+            Me.HandleSaveClick(sender, e)
         ElseIf key = Keys.F12 Then
             ' Suppressing the key press keeps F12 from reaching the focused control.
             e.SuppressKeyPress = True
@@ -50,7 +50,7 @@ Partial Public Class frmInvBillMain
 
     Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Me.lblScreenHeader.Font = New Font(Common.FontNormal.FontFamily, 12, FontStyle.Bold, GraphicsUnit.Point, CType(163, Byte))
+        Me.lblTitle.Font = New Font(Common.FontNormal.FontFamily, 12, FontStyle.Bold, GraphicsUnit.Point, CType(163, Byte))
         Me.ShowInTaskbar = False
         ' OnMainKeyDown depends on this to see keys before the focused child control does.
         Me.KeyPreview = True
@@ -61,6 +61,6 @@ Partial Public Class frmInvBillMain
         Me.txtSearch.Text = ""
         Dim isChang As Boolean = currencyObject.ChangeCurrency(Me.DrtCurrency, False)
         Me.ConfigureGridColumns()
-        Me.dtmBillDate.Value = DateTime.Today
+        Me.InvoiceDatePicker.Value = DateTime.Today
     End Sub
 End Class

@@ -13,31 +13,25 @@ Partial Public Class frmInvBillMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Whether the list's columns can be edited and are shown, where a column sets no other value.
-    ''' </summary>
-    Private Const DEFAULT_EDIT As Boolean = False
-    Private Const DEFAULT_COL_Visible As Boolean = True
-
-    ''' <summary>
-    ''' Each field name must exist in gridViewBillDetails's columns: ColumnByFieldName returns Nothing for an
+    ''' Each field name must exist in GridView1's columns: ColumnByFieldName returns Nothing for an
     ''' unknown name, and the next assignment then throws.
     ''' </summary>
     Private Sub ConfigureGridColumns()
         ' Editing is switched on or off for the whole view here and again per column through the
         ' same DEFAULT_EDIT flag. A column can only be edited when both allow it.
-        gridViewBillDetails.OptionsBehavior.Editable = DEFAULT_EDIT
-        gridViewBillDetails.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
-        gridViewBillDetails.OptionsSelection.CheckBoxSelectorColumnWidth = 8
+        GridView1.OptionsBehavior.Editable = DEFAULT_EDIT
+        GridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
+        GridView1.OptionsSelection.CheckBoxSelectorColumnWidth = 8
         ' Selection is shown in the row indicator, and the check box selector column is kept 8
         ' pixels wide.
-        gridViewBillDetails.OptionsSelection.UseIndicatorForSelection = True
+        GridView1.OptionsSelection.UseIndicatorForSelection = True
         Dim c As GridColumn
 
         ' Several visible indexes repeat (27 and 29 appear more than once). Setting VisibleIndex
         ' inserts a column at that position and shifts the others, so the final order depends on
         ' the order of these blocks. Moving a block changes the layout.
-        c = gridViewBillDetails.Columns.ColumnByFieldName("ItmName")
-        c.Caption = Support.StringTable2.GetString(96471)
+        c = GridView1.Columns.ColumnByFieldName("ItmName")
+        c.Caption = dicLabelsStore(96471)
         ' Every column here is declared with UnboundType String, so the grid types its values as
         ' strings.
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
@@ -45,162 +39,162 @@ Partial Public Class frmInvBillMain
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 27
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("NoOfItm1")
+        c = GridView1.Columns.ColumnByFieldName("NoOfItm1")
         c.Caption = "Σύνολο"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 29
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("NoOfItm2")
-        c.Caption = Support.StringTable2.GetString(96490)
+        c = GridView1.Columns.ColumnByFieldName("NoOfItm2")
+        c.Caption = dicLabelsStore(96490)
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 32
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("LineVal")
-        c.Caption = Support.StringTable2.GetString(27406)
+        c = GridView1.Columns.ColumnByFieldName("LineVal")
+        c.Caption = dicLabelsStore(27406)
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 35
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("VatPercent")
+        c = GridView1.Columns.ColumnByFieldName("VatPercent")
         c.Caption = "ΦΠΑ %"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 36
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("LineDsc")
-        c.Caption = "Κα " & Support.StringTable2.GetString(27431)
+        c = GridView1.Columns.ColumnByFieldName("LineDsc")
+        c.Caption = "Κα " & dicLabelsStore(27431)
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 40
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("PriceNoVat")
+        c = GridView1.Columns.ColumnByFieldName("PriceNoVat")
         c.Caption = "Τιμή Μον Χ.Φ.Π.Α."
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 43
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("TotNoVat")
+        c = GridView1.Columns.ColumnByFieldName("TotNoVat")
         c.Caption = "Σύν. Χ.Φ.Π.Α."
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 46
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("PriceVat")
+        c = GridView1.Columns.ColumnByFieldName("PriceVat")
         c.Caption = "Τιμή Μο ΦΠΑ"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 49
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("TotalNoVAT")
+        c = GridView1.Columns.ColumnByFieldName("TotalNoVAT")
         c.Caption = "Γεν Συν. Χ.Φ.Π.Α Επι Πληθ"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 51
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("Currency")
+        c = GridView1.Columns.ColumnByFieldName("Currency")
         c.Caption = "Νόμισμα"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = False
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 92
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("APUSVal")
+        c = GridView1.Columns.ColumnByFieldName("APUSVal")
         c.Caption = "Αξία απαλλασσόμενη"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 15
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("ItemCode")
+        c = GridView1.Columns.ColumnByFieldName("ItemCode")
         c.Caption = "Κωδικός Είδους"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 1
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("ItmClass")
+        c = GridView1.Columns.ColumnByFieldName("ItmClass")
         c.Caption = "Κλάση Είδους"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 2
 
-        Dim c1 = gridViewBillDetails.Columns.ColumnByFieldName("VatExVal")
+        Dim c1 = GridView1.Columns.ColumnByFieldName("VatExVal")
         c1.Caption = "Ο.Φ.Α Επι Αξιας"
         c1.UnboundType = DevExpress.Data.UnboundColumnType.String
         c1.Visible = DEFAULT_COL_Visible
         c1.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c1.VisibleIndex = 27
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("VatExNum")
+        c = GridView1.Columns.ColumnByFieldName("VatExNum")
         c.Caption = "Ο.Φ.Α Επι Αριθμ"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 29
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("Stamp")
+        c = GridView1.Columns.ColumnByFieldName("Stamp")
         c.Caption = "Χαρτόσημο"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 27
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("StampCode")
+        c = GridView1.Columns.ColumnByFieldName("StampCode")
         c.Caption = "Κωδικός"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 26
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("StampPerc")
+        c = GridView1.Columns.ColumnByFieldName("StampPerc")
         c.Caption = "Ποσοστό %"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 28
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("StampAmount")
+        c = GridView1.Columns.ColumnByFieldName("StampAmount")
         c.Caption = "Ποσό"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 25
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("RecItem01")
+        c = GridView1.Columns.ColumnByFieldName("RecItem01")
         c.Caption = ""
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 17
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("GroupCode")
-        c.Caption = Support.StringTable2.GetString(27653)
+        c = GridView1.Columns.ColumnByFieldName("GroupCode")
+        c.Caption = dicLabelsStore(27653)
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 4
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("CustomItem")
+        c = GridView1.Columns.ColumnByFieldName("CustomItem")
         c.Caption = "Πελατειακός Κωδικός"
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
         c.VisibleIndex = 3
 
-        c = gridViewBillDetails.Columns.ColumnByFieldName("ItemBarCode")
-        c.Caption = Support.StringTable2.GetString(27653)
+        c = GridView1.Columns.ColumnByFieldName("ItemBarCode")
+        c.Caption = dicLabelsStore(27653)
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = DEFAULT_COL_Visible
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
@@ -210,7 +204,7 @@ Partial Public Class frmInvBillMain
         ' does not validate the value, so an integer outside the enum's defined values is passed
         ' on unchanged.
         Dim sbs As GroupFooterShowMode = CType(ConvertToIntergerPipo(GlobalSettings.pStr_BillSubTotalShow, 1), GroupFooterShowMode)
-        With gridViewBillDetails
+        With GridView1
             .FocusRectStyle = DrawFocusRectStyle.RowFocus
             ' The selected row keeps a white background and only its text turns dark blue.
             .Appearance.SelectedRow.BackColor = Color.White

@@ -30,14 +30,14 @@ Partial Public Class frmInvBillMain
                     StringTable2.GetString(37988) & sSearch &
                     StringTable2.GetString(98064) & sSearch &
                     StringTable2.GetString(28968) & sSearch &
-                    StringTable2.GetString(98123) & RecordStore.Defaults.MasterCompanyId &
+                    StringTable2.GetString(98123) & RecordStore.Product.CompanyId &
                     StringTable2.GetString(98244)
             Else
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(98335) & RecordStore.Defaults.MasterCompanyId &
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(98335) & RecordStore.Product.CompanyId &
                     StringTable2.GetString(98456) & lInvID & StringTable2.GetString(98244)
             End If
         Else
-            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(98335) & RecordStore.Defaults.MasterCompanyId & StringTable2.GetString(98244)
+            DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(98335) & RecordStore.Product.CompanyId & StringTable2.GetString(98244)
         End If
 
         _invoiceTable = New DataTable()
@@ -82,9 +82,9 @@ Partial Public Class frmInvBillMain
         ' from it.
         txtSearch.Text = ""
         Dim bFocused As Boolean = txtSearch.Focus()
-        lblRecordCount.Text = StringTable2.GetString(29531) & nCount & StringTable2.GetString(29550)
+        lblCount.Text = StringTable2.GetString(29531) & nCount & StringTable2.GetString(29550)
         ' Each element is enabled only when its stored value is nonzero.
-        gridBillDetails.Parent.Enabled = ResourceReader.ReadInt32(52884) <> 0
+        grdInvoice.Parent.Enabled = ResourceReader.ReadInt32(52884) <> 0
         btnEdit.Enabled = ResourceReader.ReadInt32(52888) <> 0
         Return _invoiceTable
     End Function

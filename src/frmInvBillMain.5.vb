@@ -15,9 +15,9 @@ Partial Public Class frmInvBillMain
         ' Modes 0 and 1 differ only in the final clause.
         Select Case mode
             Case 0
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(98499) & RecordStore.Defaults.StoreID & StringTable2.GetString(98616) & StringDateHelpers.FormatDateLong(DatabaseModule.StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(DatabaseModule.EndTime) & StringTable2.GetString(98713)
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(98499) & RecordStore.Defaults.BranchId & StringTable2.GetString(98616) & FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(98713)
             Case 1
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(98499) & RecordStore.Defaults.StoreID & StringTable2.GetString(98616) & StringDateHelpers.FormatDateLong(DatabaseModule.StartTime) & StringTable2.GetString(29784) & StringDateHelpers.FormatDateLong(DatabaseModule.EndTime) & StringTable2.GetString(98849)
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(98499) & RecordStore.Defaults.BranchId & StringTable2.GetString(98616) & FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(98849)
         End Select
 
         ' Each call replaces the field with a new table, so tables returned earlier are not
@@ -57,10 +57,10 @@ Partial Public Class frmInvBillMain
         txtSearch.Text = ""
         txtSearch.Focus()
 
-        lblRecordCount.Text = StringTable2.GetString(29531) & count & StringTable2.GetString(29550)
+        lblCount.Text = StringTable2.GetString(29531) & count & StringTable2.GetString(29550)
 
         ' Any nonzero stored value enables grid editing or printing; zero disables it.
-        gridViewBillDetails.OptionsBehavior.Editable = ConstantTable.ReadInt32(53016) <> 0
+        gvInvoices.OptionsBehavior.Editable = ConstantTable.ReadInt32(53016) <> 0
         btnPrint.Enabled = ConstantTable.ReadInt32(53020) <> 0
 
         Return _invoiceTable

@@ -9,43 +9,43 @@ Partial Public Class frmInvBillMain
     Public Sub GroupAllData()
         ' Grouping and group summaries are cleared first, so calling this again does not add a
         ' second set of group summary items.
-        Me.gridViewBillDetails.ClearGrouping()
-        Me.gridViewBillDetails.GroupSummary.Clear()
-        Me.gridViewBillDetails.OptionsView.ShowFooter = True
-        Me.gridViewBillDetails.OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleAlways
+        Me.gvBill.ClearGrouping()
+        Me.gvBill.GroupSummary.Clear()
+        Me.gvBill.OptionsView.ShowFooter = True
+        Me.gvBill.OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleAlways
         Dim lColumn As DevExpress.XtraGrid.Columns.GridColumn
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
 
-        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName("Num")
+        lColumn = Me.gvBill.Columns.ColumnByFieldName("Num")
         ' A Custom summary shows a value only when the view's custom summary event supplies one.
         ' ColumnByFieldName returns Nothing for a missing field, so each named field must exist in
         ' the bound data.
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
-        lColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
-        Dim oColumn As DevExpress.XtraGrid.GridGroupSummaryItem = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "Num"), DevExpress.XtraGrid.GridGroupSummaryItem)
+        lColumn.SummaryItem.DisplayFormat = lgc.getMsg(31518)
+        Dim oColumn As DevExpress.XtraGrid.GridGroupSummaryItem = CType(Me.gvBill.GroupSummary.Add(SummaryItemType.Custom, "Num"), DevExpress.XtraGrid.GridGroupSummaryItem)
 
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
-        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName("AmountTotal")
+        lColumn = Me.gvBill.Columns.ColumnByFieldName("AmountTotal")
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
-        lColumn.SummaryItem.DisplayFormat = StringTable2.GetString(99053)
+        lColumn.SummaryItem.DisplayFormat = lgc.getMsg(99053)
 
-        oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "AmountTotal"), DevExpress.XtraGrid.GridGroupSummaryItem)
+        oColumn = CType(Me.gvBill.GroupSummary.Add(SummaryItemType.Custom, "AmountTotal"), DevExpress.XtraGrid.GridGroupSummaryItem)
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
 
-        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName(StringTable2.GetString(85296))
+        lColumn = Me.gvBill.Columns.ColumnByFieldName(lgc.getMsg(85296))
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
-        lColumn.SummaryItem.DisplayFormat = StringTable2.GetString(99090)
-        oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, StringTable2.GetString(85296)), DevExpress.XtraGrid.GridGroupSummaryItem)
+        lColumn.SummaryItem.DisplayFormat = lgc.getMsg(99090)
+        oColumn = CType(Me.gvBill.GroupSummary.Add(SummaryItemType.Custom, lgc.getMsg(85296)), DevExpress.XtraGrid.GridGroupSummaryItem)
         lColumn = New DevExpress.XtraGrid.Columns.GridColumn
 
-        lColumn = Me.gridViewBillDetails.Columns.ColumnByFieldName("NumberBill")
+        lColumn = Me.gvBill.Columns.ColumnByFieldName("NumberBill")
         lColumn.SummaryItem.SummaryType = SummaryItemType.Custom
 
-        lColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        oColumn = CType(Me.gridViewBillDetails.GroupSummary.Add(SummaryItemType.Custom, "NumberBill"), DevExpress.XtraGrid.GridGroupSummaryItem)
+        lColumn.SummaryItem.DisplayFormat = lgc.getMsg(31559)
+        oColumn = CType(Me.gvBill.GroupSummary.Add(SummaryItemType.Custom, "NumberBill"), DevExpress.XtraGrid.GridGroupSummaryItem)
     End Sub
     Private Sub OnFormLoad2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Call EditToolBar(Me)
@@ -77,11 +77,11 @@ Partial Public Class frmInvBillMain
     Private Sub OnRefreshRequested(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
 
         If AppFlags.IsQuietMode Then
-            DatabaseModule.SqlText = StringTable2.GetString(99131)
+            DatabaseModule.SqlText = lgc.getMsg(99131)
             ' In quiet mode, more than one counted row shows a message and returns without opening
             ' the detail.
-            If _database.RecordCount(DatabaseModule.SqlText) > 1 Then
-                Dim lResult As DialogResult = MessageBox.Show(StringTable2.GetString(73233), StringTable2.GetString(9311), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+            If GroupBillRowCount(_database, DatabaseModule.SqlText) > 1 Then
+                Dim lResult As DialogResult = MessageBox.Show(lgc.getMsg(73233), lgc.getMsg(9311), MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                 Exit Sub
             End If
         End If
@@ -92,21 +92,21 @@ Partial Public Class frmInvBillMain
         Call ShowBillDetail()
     End Sub
     Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
+        Me.GridControl1.DataSource = BuildInvoiceTable(False, 0)
         Call ConfigureGridColumns()
         Me.Refresh()
     End Sub
     Private Sub OnProcessBills(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        If TryCast(Me.gridBillDetails.MainView, GridView).RowCount = 0 Then
+        If TryCast(Me.GridControl1.MainView, GridView).RowCount = 0 Then
         Else
             Try
                 ' Any failure reading or converting the cell goes to the Catch, and nothing opens.
-                _lastBillCount = CLng(Me.gridViewBillDetails.GetRowCellValue(Me.gridViewBillDetails.FocusedRowHandle, Me.gridViewBillDetails.Columns.ColumnByFieldName(StringTable2.GetString(96471))))
+                _lastBillCount = CLng(Me.gvBill.GetRowCellValue(Me.gvBill.FocusedRowHandle, Me.gvBill.Columns.ColumnByFieldName(lgc.getMsg(96471))))
                 ' Only a positive value in the focused row opens the detail.
                 If IsNothing(_lastBillCount) Or (_lastBillCount > 0) = False Then
                     Exit Sub
                 End If
-                If TryCast(Me.gridBillDetails.MainView, GridView).RowCount = 0 Then
+                If TryCast(Me.GridControl1.MainView, GridView).RowCount = 0 Then
                     Exit Sub
                 End If
                 ' The flags are true only while ShowBillDetail runs, and they are cleared as soon
@@ -123,15 +123,15 @@ Partial Public Class frmInvBillMain
 
     Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
         ' Blank or non-string search text ignores every key, Enter included.
-        If Trim(Me.txtSearch.Text) = "" Or IsString(Trim(Me.txtSearch.Text)) = False Then
+        If Trim(Me.tNomTiers.Text) = "" Or IsString(Trim(Me.tNomTiers.Text)) = False Then
         Else
             If e.KeyChar = ChrW(13) Then
                 ' Marking Enter handled keeps it from reaching the text box.
                 e.Handled = True
-                Me.txtSearch.Text = Replace(Trim(Me.txtSearch.Text), StringTable2.GetString(232), "")
-                Me.txtSearch.Text = Replace(Trim(Me.txtSearch.Text), StringTable2.GetString(10647), "")
-                Me.txtSearch.Text = Replace(Trim(Me.txtSearch.Text), StringTable2.GetString(10650), "")
-                Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
+                Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(232), "")
+                Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(10647), "")
+                Me.tNomTiers.Text = Replace(Trim(Me.tNomTiers.Text), lgc.getMsg(10650), "")
+                Me.GridControl1.DataSource = BuildInvoiceTable(False, 0)
                 Call ConfigureGridColumns()
                 Me.Refresh()
             End If
@@ -145,13 +145,13 @@ Partial Public Class frmInvBillMain
         End If
     End Sub
     Private Sub OnReloadClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
-        Me.gridViewBillDetails.ClearGrouping()
-        Me.gridViewBillDetails.GroupSummary.Clear()
-        Me.gridBillDetails.DataSource = BuildInvoiceTable(False, 0)
+        Me.gvBill.ClearGrouping()
+        Me.gvBill.GroupSummary.Clear()
+        Me.GridControl1.DataSource = BuildInvoiceTable(False, 0)
         Call ConfigureGridColumns()
         Me.Refresh()
         ' This runs after ConfigureGridColumns, so hiding the column is the last setting applied.
-        Me.gridViewBillDetails.Columns.ColumnByFieldName(StringTable2.GetString(87861)).Visible = False
+        Me.gvBill.Columns.ColumnByFieldName(lgc.getMsg(87861)).Visible = False
     End Sub
 
 End Class

@@ -19,52 +19,52 @@ Partial Public Class frmInvBillMain
         Dim flag As Boolean = If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(53220)
         If Not flag Then
             ' The grid is bound before any column is looked up by name below.
-            GridBinder.Invoke(gridBillDetails, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(53224))))
+            GridBinder.Invoke(dgvinvdetmain, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(53224))))
             Holder1012.Invoke(Me)
 
             ' The early exit comes after binding, so the grid keeps its data even when no
             ' summaries are added.
-            flag = PanelRegistry.Invoke(gridViewBillDetails) = ResourceReader.ReadInt32(53228)
+            flag = PanelRegistry.Invoke(grdViewDetl) = ResourceReader.ReadInt32(53228)
             If flag Then
                 Exit Sub
             End If
 
-            GridRefresher.Invoke(gridViewBillDetails)
+            GridRefresher.Invoke(grdViewDetl)
             ' This runs on the same collection the four items are added to below, before any of
             ' them.
-            CostCenters.Invoke(QuantityRounder.Invoke(gridViewBillDetails))
+            CostCenters.Invoke(QuantityRounder.Invoke(grdViewDetl))
             ' The column set here is the one the first summary item uses as its field.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewBillDetails), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53232))
-            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewBillDetails), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53236) <> 0)
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gridViewBillDetails), CType(ResourceReader.ReadInt32(53240), GroupFooterShowMode))
+            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53232))
+            ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53236) <> 0)
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(grdViewDetl), CType(ResourceReader.ReadInt32(53240), GroupFooterShowMode))
 
             ' This is the only item not attached to a display column.
             item = Holder120.Create()
             Holder084.Invoke(item, StringTable2.GetString(87861))
             SummaryTypeSetter.Invoke(item, CType(ResourceReader.ReadInt32(53244), SummaryItemType))
             ScheduleHolder.Invoke(item, StringTable2.GetString(31885))
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewBillDetails), item)
+            ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item)
 
             item1 = Holder120.Create()
             Holder084.Invoke(item1, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(item1, CType(ResourceReader.ReadInt32(53248), SummaryItemType))
             ScheduleHolder.Invoke(item1, StringTable2.GetString(31930))
-            QuarryHolder.Invoke(item1, CypressHolder.Invoke(UnitHolder.Invoke(gridViewBillDetails), StringTable2.GetString(27584)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewBillDetails), item1)
+            QuarryHolder.Invoke(item1, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(27584)))
+            ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item1)
 
             item2 = Holder120.Create()
             Holder084.Invoke(item2, StringTable2.GetString(85260))
             SummaryTypeSetter.Invoke(item2, CType(ResourceReader.ReadInt32(53252), SummaryItemType))
             ScheduleHolder.Invoke(item2, StringTable2.GetString(99182))
-            QuarryHolder.Invoke(item2, CypressHolder.Invoke(UnitHolder.Invoke(gridViewBillDetails), StringTable2.GetString(85260)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewBillDetails), item2)
+            QuarryHolder.Invoke(item2, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85260)))
+            ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item2)
 
             item3 = Holder120.Create()
             Holder084.Invoke(item3, StringTable2.GetString(85296))
             SummaryTypeSetter.Invoke(item3, CType(ResourceReader.ReadInt32(53256), SummaryItemType))
             ScheduleHolder.Invoke(item3, StringTable2.GetString(99217))
-            QuarryHolder.Invoke(item3, CypressHolder.Invoke(UnitHolder.Invoke(gridViewBillDetails), StringTable2.GetString(85296)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewBillDetails), item3)
+            QuarryHolder.Invoke(item3, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85296)))
+            ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item3)
         End If
 
     End Sub

@@ -4,20 +4,20 @@ Partial Public Class frmInvBillMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Reloads the invoice grid for the range in dtpDateBegin and dtpDateEnd. Any exception is
+    ''' Reloads the invoice grid for the range in dteFromDate and dteToDate. Any exception is
     ''' shown in a message box and the form stays open.
     ''' </summary>
     Private Sub OnFormLoad3(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchDate.Click
         Dim nIndex01 As Long
         Dim grvDetailView As DevExpress.XtraGrid.Views.Grid.GridView
 
-        DatabaseModule.SqlText = "select * from " & RecordStore.Defaults.InvoiceTable.ToString() & "" & StringDateHelpers.FormatDateLong(dtpDateBegin.Value) & "" & StringDateHelpers.FormatDateLong(dtpDateEnd.Value) & ""
+        DatabaseModule.SqlText = "select * from " & RecordStore.Defaults.InvoiceTable.ToString() & "" & Me.FormatDateForSql(dteFromDate.EditValue) & "" & Me.FormatDateForSql(dteToDate.EditValue) & ""
 
         Try
             ' Old columns and data are cleared first so indexes 0 to 8 refer to this load's
             ' columns.
-            gridViewBillDetails.Columns.Clear()
-            gridBillDetails.DataSource = Nothing
+            grv_gdn_invoice_dtl.Columns.Clear()
+            gridM10.DataSource = Nothing
             ConfigureGridColumns()
 
             ' The shared connection is opened only when closed and is left open afterwards.
@@ -25,18 +25,18 @@ Partial Public Class frmInvBillMain
                 DatabaseModule.Connection.Open()
             End If
 
-            nIndex01 = _database.DataSetBound(DatabaseModule.SqlText, "fk_gdn_invoice_mst_id", gridBillDetails)
+            nIndex01 = _database.GetSingleValue_II(DatabaseModule.SqlText, "fk_gdn_invoice_mst_id", gridM10)
 
             ' A zero result blanks the label rather than showing a count.
             If nIndex01 <> 0 Then
-                lblRecordCount.Text = "" & Format(nIndex01, "") & ""
+                lblTotalRecords.Text = "" & Format(nIndex01, "") & ""
             Else
-                lblRecordCount.Text = ""
+                lblTotalRecords.Text = ""
             End If
 
             ' Columns are set by position, so the query must return at least nine columns in
             ' this order. With fewer, an exception is raised and caught below.
-            With gridViewBillDetails
+            With grv_gdn_invoice_dtl
                 .Columns(0).Caption = ""
                 .Columns(0).Visible = False
                 .Columns(1).Caption = ""
@@ -67,7 +67,7 @@ Partial Public Class frmInvBillMain
 
                 Me.Refresh()
 
-                grvDetailView = CType(gridBillDetails.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                grvDetailView = CType(gridM10.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                 ' DefaultFont is shared, so this changes the default for every DevExpress
                 ' appearance in the process, not only this grid.
                 DevExpress.Utils.AppearanceObject.DefaultFont = New Font("", 8.25F)
@@ -79,7 +79,7 @@ Partial Public Class frmInvBillMain
                     .OptionsCustomization.AllowFilter = False
                 End With
 
-                With gridViewBillDetails
+                With grv_gdn_invoice_dtl
                     .IndicatorWidth = 30
                     .RowHeight = 20
                     .OptionsView.ShowFooter = True
@@ -94,7 +94,7 @@ Partial Public Class frmInvBillMain
                     .OptionsView.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleAlways
                 End With
 
-                gridViewBillDetails.OptionsSelection.MultiSelect = False
+                grv_gdn_invoice_dtl.OptionsSelection.MultiSelect = False
                 ' Printing is enabled only when every step above finished without an
                 ' exception.
                 btnPrint.Enabled = True

@@ -4,7 +4,7 @@ Partial Public Class frmInvBillMain
     Inherits System.Windows.Forms.Form
 
     Private Sub ExportBill(sender As Object, e As EventArgs) Handles btnGenerateRecFacture.Click
-        If gridViewBillDetails.RowCount = 0 Then
+        If cxgSerieFHNumbers.RowCount = 0 Then
 
             Return
         End If
@@ -26,13 +26,13 @@ Partial Public Class frmInvBillMain
         Dim Printing As PrintingSystem
 
         If dlgOp.ShowDialog = vbOK Then
-            gridViewBillDetails.OptionsPrint.AutoWidth = False
+            cxgSerieFHNumbers.OptionsPrint.AutoWidth = False
 
             Printing = New DevExpress.XtraPrinting.PrintingSystem()
 
             Printer = New DevExpress.XtraPrinting.PrintableComponentLink(Printing)
 
-            Printer.Component = Me.gridBillDetails
+            Printer.Component = Me.cxgDetaliu
 
             Printer.CreateDocument()
 
@@ -51,7 +51,7 @@ Partial Public Class frmInvBillMain
     End Sub
 
     Private Sub ProcessRowIndexes(sender As Object, e As EventArgs) Handles btnPrintBill.Click
-        If gridViewBillDetails.RowCount = 0 Then
+        If cxgSerieFHNumbers.RowCount = 0 Then
 
             Return
         End If
@@ -59,7 +59,7 @@ Partial Public Class frmInvBillMain
         If Support.AppFlags.IsQuietMode Then
             MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
-            Dim varray As Integer() = gridViewBillDetails.GetSelectedRows()
+            Dim varray As Integer() = cxgSerieFHNumbers.GetSelectedRows()
             ' More than 300 selected rows needs confirmation; No returns before any row is
             ' touched.
             If varray.Length > 300 Then
@@ -71,37 +71,37 @@ Partial Public Class frmInvBillMain
 
             End If
             ' BeginUpdate holds repainting while rows are deleted one by one, until EndUpdate.
-            gridViewBillDetails.BeginUpdate()
+            cxgSerieFHNumbers.BeginUpdate()
             Dim j As Integer = 0
             Dim IdFactura As Long
 
             ' Walk the selection from the end so that deleting a row never shifts the handles
             ' still waiting to be processed.
             For j = varray.Length - 1 To 0 Step -1
-                If CLng(gridViewBillDetails.GetRowCellValue(gridViewBillDetails.FocusedRowHandle, gridViewBillDetails.Columns("Id")).ToString()) = 0 Then
+                If CLng(cxgSerieFHNumbers.GetRowCellValue(cxgSerieFHNumbers.FocusedRowHandle, cxgSerieFHNumbers.Columns("Id")).ToString()) = 0 Then
                     Return
                 End If
 
                 Dim rowHandle As Integer = varray(j)
-                If rowHandle >= 0 Then IdFactura = CLng(gridViewBillDetails.GetRowCellValue(rowHandle, "Id"))
+                If rowHandle >= 0 Then IdFactura = CLng(cxgSerieFHNumbers.GetRowCellValue(rowHandle, "Id"))
                 Dim sstr As String = "Tipareste_Serie_OPF " & IdFactura
                 ' The second procedure runs only when the first load succeeds.
-                If (_database.DoSQL(sstr)) Then
+                If (_database.LoadDatafromDataBase(sstr)) Then
                     sstr = "Tipareste_Serie_OPF_doc " & IdFactura
-                    _database.DoSQL(sstr)
+                    _database.LoadDatafromDataBase(sstr)
                 End If
                 ' The row leaves the grid whether or not the procedures succeeded, so lblTotal
                 ' shows the rows still to print.
-                gridViewBillDetails.DeleteRow(rowHandle)
-                lblRecordCount.Text = "" & gridViewBillDetails.RowCount & ""
+                cxgSerieFHNumbers.DeleteRow(rowHandle)
+                lblTotal.Text = "" & cxgSerieFHNumbers.RowCount & ""
 
             Next
-            gridViewBillDetails.EndUpdate()
+            cxgSerieFHNumbers.EndUpdate()
         End If
     End Sub
 
     Private Sub HandleGridMouseDown(ByVal sender As Object, ByVal e As EventArgs) Handles gridViewBillDetails.MouseDown
-        If TryCast(gridBillDetails.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then
+        If TryCast(cxgDetaliu.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then
 
             Return
         End If
@@ -115,11 +115,11 @@ Partial Public Class frmInvBillMain
         End If
 
         Try
-            _lastBillCount = CLng(gridViewBillDetails.GetRowCellValue(gridViewBillDetails.FocusedRowHandle, gridViewBillDetails.Columns("Id")).ToString())
+            _lastBillCount = CLng(cxgSerieFHNumbers.GetRowCellValue(cxgSerieFHNumbers.FocusedRowHandle, cxgSerieFHNumbers.Columns("Id")).ToString())
             ' An Id of zero or less on the focused row means there is no bill to show.
             If IsNothing(_lastBillCount) Or _lastBillCount <= 0 Then Exit Sub
 
-            If TryCast(gridBillDetails.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Exit Sub
+            If TryCast(cxgDetaliu.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Exit Sub
 
             Support.DatabaseModule.IsDataLoaded = False
             Support.DatabaseModule.IsUpdating = True
@@ -132,7 +132,7 @@ Partial Public Class frmInvBillMain
 
     End Sub
 
-    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles dtpDateBegin.KeyDown
+    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles dteFromDate.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Stops Enter from reaching the control itself.
             e.SuppressKeyPress = True
@@ -141,7 +141,7 @@ Partial Public Class frmInvBillMain
 
     End Sub
 
-    Private Sub HandleShortcutKeyDown(sender As Object, e As KeyEventArgs) Handles dtpDateEnd.KeyDown
+    Private Sub HandleShortcutKeyDown(sender As Object, e As KeyEventArgs) Handles dteToDate.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             SendKeys.Send("")

@@ -36,6 +36,8 @@ Partial Class frmInvBillMain
         Me.lblBillTime = New System.Windows.Forms.Label()
         Me.gridBillDetails = New DevExpress.XtraGrid.GridControl()
         Me.gridViewBillDetails = New DevExpress.XtraGrid.Views.Grid.GridView()
+        ' The list's column set-up reaches the same view as GridView1.
+        Me.GridView1 = Me.gridViewBillDetails
         Me.btnPrintClientBarcode = New System.Windows.Forms.Button()
         Me.lblClient = New System.Windows.Forms.Label()
         Me.lblItem = New System.Windows.Forms.Label()
@@ -44,9 +46,9 @@ Partial Class frmInvBillMain
         Me.btnGenerateRecFacture = New DevComponents.DotNetBar.ButtonItem()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.dtpDateBegin = New System.Windows.Forms.DateTimePicker()
+        Me.dteFromDate = New DevExpress.XtraEditors.DateEdit()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.dtpDateEnd = New System.Windows.Forms.DateTimePicker()
+        Me.dteToDate = New DevExpress.XtraEditors.DateEdit()
         Me.btnSearchDate = New System.Windows.Forms.Button()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.txtSearch = New System.Windows.Forms.TextBox()
@@ -73,7 +75,8 @@ Partial Class frmInvBillMain
         Me.mtlbrPosMaintenance.Expanded = False
         Me.mtlbrPosMaintenance.Font = New System.Drawing.Font("Segoe UI", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.mtlbrPosMaintenance.ForeColor = System.Drawing.Color.Black
-        Me.mtlbrPosMaintenance.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnNew, Me.btnEdit, Me.btnSearchClient, Me.btnSearchItem, Me.btnQtyPrice, Me.btnSave, Me.btnRefresh, Me.btnItemGroupDateInvoice, Me.btnNavigate, Me.btnPrint, Me.btnPrintMenu, Me.btnGenerateRecFacture, Me.btnOther, Me.btnClose})
+        Me.mtlbrPosMaintenance.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnNew, Me.btnEdit, Me.btnSearchClient, Me.btnSearchItem, Me.btnQtyPrice, Me.btnSave, Me.btnRefresh, Me.btnNavigate, Me.btnPrint, Me.btnPrintMenu, Me.btnOther, Me.btnClose})
+        Me.mtlbrPosMaintenance.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnItemGroupDateInvoice, Me.btnGenerateRecFacture})
         Me.mtlbrPosMaintenance.LicenseKey = "YOUR-LICENSE-KEY"
         Me.mtlbrPosMaintenance.Location = New System.Drawing.Point(2, 2)
         Me.mtlbrPosMaintenance.Name = "mtlbrPosMaintenance"
@@ -438,9 +441,9 @@ Partial Class frmInvBillMain
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.Label1)
-        Me.GroupBox1.Controls.Add(Me.dtpDateBegin)
+        Me.GroupBox1.Controls.Add(Me.dteFromDate)
         Me.GroupBox1.Controls.Add(Me.Label3)
-        Me.GroupBox1.Controls.Add(Me.dtpDateEnd)
+        Me.GroupBox1.Controls.Add(Me.dteToDate)
         Me.GroupBox1.Controls.Add(Me.btnSearchDate)
         Me.GroupBox1.Controls.Add(Me.Label12)
         Me.GroupBox1.Controls.Add(Me.txtSearch)
@@ -462,13 +465,13 @@ Partial Class frmInvBillMain
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "From"
         '
-        'dtpDateBegin
+        'dteFromDate
         '
-        Me.dtpDateBegin.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.dtpDateBegin.Location = New System.Drawing.Point(60, 20)
-        Me.dtpDateBegin.Name = "dtpDateBegin"
-        Me.dtpDateBegin.Size = New System.Drawing.Size(130, 29)
-        Me.dtpDateBegin.TabIndex = 1
+        Me.dteFromDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dteFromDate.Location = New System.Drawing.Point(60, 20)
+        Me.dteFromDate.Name = "dteFromDate"
+        Me.dteFromDate.Size = New System.Drawing.Size(130, 29)
+        Me.dteFromDate.TabIndex = 1
         '
         'Label3
         '
@@ -479,13 +482,13 @@ Partial Class frmInvBillMain
         Me.Label3.TabIndex = 2
         Me.Label3.Text = "To"
         '
-        'dtpDateEnd
+        'dteToDate
         '
-        Me.dtpDateEnd.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.dtpDateEnd.Location = New System.Drawing.Point(235, 20)
-        Me.dtpDateEnd.Name = "dtpDateEnd"
-        Me.dtpDateEnd.Size = New System.Drawing.Size(130, 29)
-        Me.dtpDateEnd.TabIndex = 3
+        Me.dteToDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dteToDate.Location = New System.Drawing.Point(235, 20)
+        Me.dteToDate.Name = "dteToDate"
+        Me.dteToDate.Size = New System.Drawing.Size(130, 29)
+        Me.dteToDate.TabIndex = 3
         '
         'btnSearchDate
         '
@@ -590,4 +593,6 @@ Partial Class frmInvBillMain
     Friend WithEvents btnGenerateRecFacture As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents DrtCurrency As System.Windows.Forms.Label
     Friend WithEvents tlt As System.Windows.Forms.ToolTip
+    Friend WithEvents dteFromDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteToDate As DevExpress.XtraEditors.DateEdit
 End Class
