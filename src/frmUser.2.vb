@@ -46,11 +46,11 @@ Partial Public Class frmUser
     Private Sub HandleFormLoad2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The charset value must fit in 0–255, or the conversion to Byte throws OverflowException.
         Me.Font = New Font("pdf-intl", 10, FontStyle.Regular, GraphicsUnit.Point, CType(ARABIC_CHARSET, Byte))
-        btnPrint.Enabled = SecurityActionAllowed(Me.Name, VIEW_METHOD)
+        btnPrint1.Enabled = SecurityActionAllowed(Me.Name, VIEW_METHOD)
         chkCashInOnly.Visible = USING_ONLY_CASH_ACCOUNT
         lblTitle.Visible = Not USING_ONLY_CASH_ACCOUNT
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
-        grdPrivilege.Text = ""
+        dgCurrent.Text = ""
         SetControlsEnabled(False)
         ConfigureGrid()
         SaveUser(ResourceReader.ReadInt32(143424) <> 0)
@@ -66,7 +66,7 @@ Partial Public Class frmUser
     ''' </summary>
     Private Sub ConfigureGrid()
         Dim checkColumn As DataGridViewCheckBoxColumn
-        Dim grid As DevComponents.DotNetBar.Controls.DataGridViewX = grdPrivilege
+        Dim grid As DevComponents.DotNetBar.Controls.DataGridViewX = dgList
         grid.AllowUserToAddRows = ResourceReader.ReadInt32(143428) <> 0
         grid.AllowUserToDeleteRows = ResourceReader.ReadInt32(143432) <> 0
         grid.AllowUserToResizeColumns = ResourceReader.ReadInt32(143436) <> 0
@@ -82,9 +82,9 @@ Partial Public Class frmUser
         Dim columnIndex3 As Integer = grid.Columns.Add(StringTable2.GetString(277915), StringTable2.GetString(278328))
         Dim columnIndex4 As Integer = grid.Columns.Add(StringTable2.GetString(278345), StringTable2.GetString(277932))
         checkColumn = New DataGridViewCheckBoxColumn()
-        ' grdPrivilege is the same grid, so the check column comes after the four text columns. Its
+        ' dgList is the same grid, so the check column comes after the four text columns. Its
         ' index is 4 when the grid starts empty.
-        Dim checkColumnIndex As Integer = grdPrivilege.Columns.Add(checkColumn)
+        Dim checkColumnIndex As Integer = dgList.Columns.Add(checkColumn)
         checkColumn.Name = StringTable2.GetString(278370)
         checkColumn.HeaderText = StringTable2.GetString(278393)
         ' The stored index must be an existing column (0–4 on an empty grid), or

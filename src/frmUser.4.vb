@@ -13,12 +13,12 @@ Partial Public Class frmUser
     ''' shows a warning, focuses that field and returns without saving.
     ''' </summary>
     Private Sub SaveUserClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
-        If (txtUserName.Text = "") Or IsNothing(txtUserName.Text) Or (txtUserName.Text.Length = 0) Then
+        If (txtLoginName.Text = "") Or IsNothing(txtLoginName.Text) Or (txtLoginName.Text.Length = 0) Then
             Dim Rs As DialogResult = MessageBox.Show(My.Resources.LoginUninitialized, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            txtUserName.Focus()
-        ElseIf txtUserName.Text.Length < 3 Then
+            txtLoginName.Focus()
+        ElseIf txtLoginName.Text.Length < 3 Then
             Dim Rs As DialogResult = MessageBox.Show(My.Resources.GeneralLastnameNotValid, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            txtUserName.Focus()
+            txtLoginName.Focus()
         ElseIf (txtPassword.Text = "") Or IsNothing(txtPassword.Text) Or (txtPassword.Text.Length = 0) Then
             Dim Rs As DialogResult = MessageBox.Show(My.Resources.LoginPasswordNotValid, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             txtPassword.Focus()
@@ -28,20 +28,20 @@ Partial Public Class frmUser
         Else
             ' The duplicate lookup runs only when the login differs, ignoring case, from the value
             ' in Tag, so re-saving a user under its own login does not count it as taken.
-            If LCase(txtUserName.Text) <> LCase(txtUserName.Tag) Then
+            If LCase(txtLoginName.Text) <> LCase(txtLoginName.Tag) Then
                 ' Doubling single quotes keeps names with apostrophes inside the SQL string
                 ' literal.
-                DatabaseModule.SqlText = "SELECT COUNT(*) FROM tblUser WHERE LoginName = '" & Replace(Trim(txtUserName.Text), "'", "''") & "'"
-                If _dataBase.CheckDuplicateID(DatabaseModule.SqlText) > 0 Then
-                    Dim Rs As DialogResult = MessageBox.Show("The login name " & Trim(txtUserName.Text) & " already exists.", "User", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    txtUserName.Focus()
+                DatabaseModule.SqlText = "SELECT COUNT(*) FROM tblUser WHERE LoginName = '" & Replace(Trim(txtLoginName.Text), "'", "''") & "'"
+                If _dataBase.GetRecordCount(DatabaseModule.SqlText) > 0 Then
+                    Dim Rs As DialogResult = MessageBox.Show("The login name " & Trim(txtLoginName.Text) & " already exists.", "User", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    txtLoginName.Focus()
                     ' Leaving here skips SaveUserRecord, so a duplicate login is never saved.
                     Exit Sub
                 End If
             End If
             If LCase(txtCompleteName.Text) <> LCase(txtCompleteName.Tag) Then
                 DatabaseModule.SqlText = "SELECT * FROM tblUser WHERE UserName = '" & Replace(txtCompleteName.Text, "'", "''") & "'"
-                If _dataBase.DuplicateName(DatabaseModule.SqlText) Then
+                If _dataBase.RecordExists(DatabaseModule.SqlText) Then
                     Dim Rs As DialogResult = MessageBox.Show("This user name already exists.", "User", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     txtCompleteName.Focus()
                     Exit Sub

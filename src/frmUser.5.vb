@@ -16,17 +16,17 @@ Partial Public Class frmUser
             sqlParts(ResourceReader.ReadInt32(143844)) = StringTable2.GetString(22544)
             sqlParts(ResourceReader.ReadInt32(143848)) = Holder045.Invoke(txtPassword)
             sqlParts(ResourceReader.ReadInt32(143852)) = StringTable2.GetString(22544)
-            sqlParts(ResourceReader.ReadInt32(143856)) = Holder045.Invoke(txtCompleteName)
+            sqlParts(ResourceReader.ReadInt32(143856)) = Holder045.Invoke(txtFullName)
             sqlParts(ResourceReader.ReadInt32(143860)) = StringTable2.GetString(22544)
-            sqlParts(ResourceReader.ReadInt32(143864)) = InstanceHolder048.Run(GetCheckedByte(chkEnable))
+            sqlParts(ResourceReader.ReadInt32(143864)) = InstanceHolder048.Run(GetCheckedByte(chkActive))
             sqlParts(ResourceReader.ReadInt32(143868)) = StringTable2.GetString(22544)
             sqlParts(ResourceReader.ReadInt32(143872)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143876), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143880)) = StringTable2.GetString(22544)
             sqlParts(ResourceReader.ReadInt32(143884)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143888), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143892)) = StringTable2.GetString(22544)
-            sqlParts(ResourceReader.ReadInt32(143896)) = SelfHolder007.Run(RecordStore.Flags.UserId)
+            sqlParts(ResourceReader.ReadInt32(143896)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
             sqlParts(ResourceReader.ReadInt32(143900)) = StringTable2.GetString(22676)
-            sqlParts(ResourceReader.ReadInt32(143904)) = SelfHolder007.Run(RecordStore.Flags.UserId)
+            sqlParts(ResourceReader.ReadInt32(143904)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
             sqlParts(ResourceReader.ReadInt32(143908)) = StringTable2.GetString(21394)
             DatabaseModule.SqlText = SharedHolder031.Run(sqlParts)
         Else
@@ -36,13 +36,13 @@ Partial Public Class frmUser
             sqlParts(ResourceReader.ReadInt32(143924)) = StringTable2.GetString(280089)
             sqlParts(ResourceReader.ReadInt32(143928)) = Holder045.Invoke(txtPassword)
             sqlParts(ResourceReader.ReadInt32(143932)) = StringTable2.GetString(280122)
-            sqlParts(ResourceReader.ReadInt32(143936)) = Holder045.Invoke(txtCompleteName)
+            sqlParts(ResourceReader.ReadInt32(143936)) = Holder045.Invoke(txtFullName)
             sqlParts(ResourceReader.ReadInt32(143940)) = StringTable2.GetString(280163)
-            sqlParts(ResourceReader.ReadInt32(143944)) = InstanceHolder048.Run(GetCheckedByte(chkEnable))
+            sqlParts(ResourceReader.ReadInt32(143944)) = InstanceHolder048.Run(GetCheckedByte(chkActive))
             sqlParts(ResourceReader.ReadInt32(143948)) = StringTable2.GetString(61327)
             sqlParts(ResourceReader.ReadInt32(143952)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143956), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143960)) = StringTable2.GetString(61368)
-            sqlParts(ResourceReader.ReadInt32(143964)) = SelfHolder007.Run(RecordStore.Flags.UserId)
+            sqlParts(ResourceReader.ReadInt32(143964)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
             sqlParts(ResourceReader.ReadInt32(143968)) = StringTable2.GetString(280190)
             sqlParts(ResourceReader.ReadInt32(143972)) = SelfHolder007.Run(_currentRecordIndex)
             sqlParts(ResourceReader.ReadInt32(143976)) = ""
@@ -52,11 +52,11 @@ Partial Public Class frmUser
             Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SavedMessage)
             SelfHolder089.Run()
         End If
-        PageLayout.Invoke(Holder41.Invoke(grdPrivilege))
+        PageLayout.Invoke(Holder41.Invoke(grdUsers))
         SaveUser(ResourceReader.ReadInt32(143980) <> 0)
         SetControlsEnabled(ResourceReader.ReadInt32(143984) <> 0)
-        Holder029.Invoke(chkEnable, ResourceReader.ReadInt32(143988) <> 0)
-        SlotHolder052.Invoke(chkEnable, ResourceReader.ReadInt32(143992) <> 0)
+        Holder029.Invoke(chkActive, ResourceReader.ReadInt32(143988) <> 0)
+        SlotHolder052.Invoke(chkActive, ResourceReader.ReadInt32(143992) <> 0)
     End Sub
 
     Private Function GetCheckedByte(ByRef checkBox As CheckBox) As Byte
@@ -68,18 +68,18 @@ Partial Public Class frmUser
     End Function
 
     Private Sub OnSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
-        PageLayout.Invoke(Holder41.Invoke(grdPrivilege))
+        PageLayout.Invoke(Holder41.Invoke(grdUsers))
         SaveUser(ResourceReader.ReadInt32(144004) <> 0)
     End Sub
 
     Private Sub OnKeyPressValidate(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
-        SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtSearch)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(144008), ResourceReader.ReadInt32(144012), CType(ResourceReader.ReadInt32(144016), CompareMethod)))
-        SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtSearch)), StringTable2.GetString(10647), "", ResourceReader.ReadInt32(144020), ResourceReader.ReadInt32(144024), CType(ResourceReader.ReadInt32(144028), CompareMethod)))
-        SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtSearch)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(144032), ResourceReader.ReadInt32(144036), CType(ResourceReader.ReadInt32(144040), CompareMethod)))
-        If SlotHolder106.Run(SelfHolder042.Run(Holder045.Invoke(txtSearch)), "", ResourceReader.ReadInt32(144044) <> 0) = ResourceReader.ReadInt32(144048) Or EmptyStringCheck.Run(SelfHolder042.Run(Holder045.Invoke(txtSearch))) = ResourceReader.ReadInt32(144052) Then
+        SlotHolder075.Invoke(txtFilter, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(144008), ResourceReader.ReadInt32(144012), CType(ResourceReader.ReadInt32(144016), CompareMethod)))
+        SlotHolder075.Invoke(txtFilter, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), StringTable2.GetString(10647), "", ResourceReader.ReadInt32(144020), ResourceReader.ReadInt32(144024), CType(ResourceReader.ReadInt32(144028), CompareMethod)))
+        SlotHolder075.Invoke(txtFilter, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(144032), ResourceReader.ReadInt32(144036), CType(ResourceReader.ReadInt32(144040), CompareMethod)))
+        If SlotHolder106.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), "", ResourceReader.ReadInt32(144044) <> 0) = ResourceReader.ReadInt32(144048) Or EmptyStringCheck.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter))) = ResourceReader.ReadInt32(144052) Then
         ElseIf InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(144056) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(144060) <> 0)
-            PageLayout.Invoke(Holder41.Invoke(grdPrivilege))
+            PageLayout.Invoke(Holder41.Invoke(grdUsers))
             SaveUser(ResourceReader.ReadInt32(144064) <> 0)
         End If
     End Sub
@@ -96,25 +96,25 @@ Partial Public Class frmUser
 
     Private Sub SetControlsEnabled(ByVal enabled As Boolean)
         ExtraCharges.Invoke(btnSave, enabled)
-        ExtraCharges.Invoke(itemAbort, enabled)
+        ExtraCharges.Invoke(btnCancel, enabled)
         ExtraCharges.Invoke(btnNew, If(enabled, 1, 0) = ResourceReader.ReadInt32(144076))
         ExtraCharges.Invoke(btnEdit, If(enabled, 1, 0) = ResourceReader.ReadInt32(144080))
-        ExtraCharges.Invoke(btnRemove, If(enabled, 1, 0) = ResourceReader.ReadInt32(144084))
-        ExtraCharges.Invoke(btnExit, If(enabled, 1, 0) = ResourceReader.ReadInt32(144088))
+        ExtraCharges.Invoke(btnDelete, If(enabled, 1, 0) = ResourceReader.ReadInt32(144084))
+        ExtraCharges.Invoke(btnClose, If(enabled, 1, 0) = ResourceReader.ReadInt32(144088))
         If (If(enabled, 1, 0) = ResourceReader.ReadInt32(144092)) Then
             SlotHolder075.Invoke(txtUserName, "")
             SlotHolder075.Invoke(txtPassword, "")
-            SlotHolder075.Invoke(txtCompleteName, "")
+            SlotHolder075.Invoke(txtFullName, "")
             Holder029.Invoke(txtUserName, ResourceReader.ReadInt32(144096) <> 0)
             Holder029.Invoke(txtPassword, ResourceReader.ReadInt32(144100) <> 0)
-            Holder029.Invoke(txtCompleteName, ResourceReader.ReadInt32(144104) <> 0)
-            SlotHolder052.Invoke(chkEnable, ResourceReader.ReadInt32(144108) <> 0)
-            Holder029.Invoke(chkEnable, ResourceReader.ReadInt32(144112) <> 0)
+            Holder029.Invoke(txtFullName, ResourceReader.ReadInt32(144104) <> 0)
+            SlotHolder052.Invoke(chkActive, ResourceReader.ReadInt32(144108) <> 0)
+            Holder029.Invoke(chkActive, ResourceReader.ReadInt32(144112) <> 0)
         Else
             Holder029.Invoke(txtUserName, ResourceReader.ReadInt32(144116) <> 0)
             Holder029.Invoke(txtPassword, ResourceReader.ReadInt32(144120) <> 0)
-            Holder029.Invoke(txtCompleteName, ResourceReader.ReadInt32(144124) <> 0)
-            Holder029.Invoke(chkEnable, ResourceReader.ReadInt32(144128) <> 0)
+            Holder029.Invoke(txtFullName, ResourceReader.ReadInt32(144124) <> 0)
+            Holder029.Invoke(chkActive, ResourceReader.ReadInt32(144128) <> 0)
         End If
     End Sub
 

@@ -2,7 +2,7 @@ Partial Public Class frmUser
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub OnUserEdited(sender As Object, e As System.EventArgs) Handles btnEdit.Click
-        If GetCurrentRow(grdPrivilege) Is Nothing Then Exit Sub
+        If GetCurrentRow(dgv1) Is Nothing Then Exit Sub
         ' Editing your own record is refused before any control changes.
         If GU("userid", GetCurrentRow(grdPrivilege)) = Support.RecordStore.Flags.UserId Then
             MessageBox.Show("You cannot edit your own detail!", gMsgTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -15,20 +15,20 @@ Partial Public Class frmUser
         b = rbView.Checked
 
         HandleFormLoad(sender, e)
-        gpNewUser.Enabled = Not b
-        btnSave.Enabled = Not b
+        pnDtl.Enabled = Not b
+        tsBtnSave.Enabled = Not b
         ' Delete and New stay enabled in both modes.
-        btnRemove.Enabled = True
-        itemAbort.Enabled = Not b
+        tsBtnDelete.Enabled = True
+        tsBtnCancel.Enabled = Not b
 
-        btnNew.Enabled = True
+        tsBtnNew.Enabled = True
 
         ssRecord.Visible = Not b
-        lblEditUserA.Visible = Not b
+        lblEdit.Visible = Not b
         lblSelect.Visible = b
 
         ' The grid is usable only in view mode, so the selection cannot change during an edit.
-        grdPrivilege.Enabled = b
+        dgv1.Enabled = b
     End Sub
 
     Private Sub OnFormIdle(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Deactivate

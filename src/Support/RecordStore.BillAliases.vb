@@ -1,5 +1,16 @@
 Namespace Global.Support
     Partial Module RecordStore
+        Partial Public Structure SessionFlags
+            ''' <summary>
+            ''' The signed-in user's id under the name the user window reads it by (UserId).
+            ''' </summary>
+            Public ReadOnly Property CurrentUserId As Integer
+                Get
+                    Return UserId
+                End Get
+            End Property
+        End Structure
+
         Partial Public Structure DefaultsRecord
             ''' <summary>
             ''' The company whose numbering row the bill window reads (CompanyId).
