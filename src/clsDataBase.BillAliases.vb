@@ -9,6 +9,11 @@ Partial Public Class clsDataBase
         Return RecordCount(Sql)
     End Function
 
+    ''' <summary>CheckDuplicateID: the count that the query gives (0 for no row).</summary>
+    Public Function CountRows(ByVal Sql As String) As Integer
+        Return CheckDuplicateID(Sql)
+    End Function
+
     ''' <summary>DataSetBound: fills the grid from the query; the number of rows.</summary>
     Public Function GetSingleValue_II(ByVal Sql As String, ByVal strTable As String, ByRef DGV As GridControl) As Long
         Return DataSetBound(Sql, strTable, DGV)

@@ -16,7 +16,7 @@ Partial Public Class frmSupplier
 
     ''' <summary>
     ''' Each key runs its action only while the matching toolbar button is enabled. Enter also needs
-    ''' ItemSelect visible, which the non-English layout turns off.
+    ''' btnSelect visible, which the non-English layout turns off.
     ''' </summary>
     Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
@@ -30,13 +30,13 @@ Partial Public Class frmSupplier
                 ' Marked handled so F5 is not passed on to the focused control before the screen
                 ' reloads.
                 e.Handled = True
-                Me.OnFormInitialize(sender, e)
+                Me.OnFormLoad(sender, e)
             Case Keys.End
                 If Me.btnLast.Enabled = True Then Me.SaveButtonClick(sender, e)
             Case Keys.Enter
-                If Me.ItemSelect.Visible And Me.ItemSelect.Enabled Then Me.SelectFocusedRow(sender, e)
+                If Me.btnSelect.Visible And Me.btnSelect.Enabled Then Me.SelectFocusedRow(sender, e)
             Case Keys.Escape
-                If Me.ItemClose.Enabled = True Then Me.Close()
+                If Me.btnClose.Enabled = True Then Me.Close()
         End Select
     End Sub
 
@@ -51,9 +51,9 @@ Partial Public Class frmSupplier
         DevExpress.Utils.AppearanceObject.DefaultFont = New System.Drawing.Font(FONT_NAME_MAIN, 14, FontStyle.Regular, GraphicsUnit.Pixel, CType(0, Byte))
 
         If isEngLish = True Then
-            Me.ItemSelect.Visible = True
-            Me.ItemPrint.Visible = True
-            Me.itemExport.Visible = True
+            Me.btnSelect.Visible = True
+            Me.btnPrint.Visible = True
+            Me.btnExport.Visible = True
             Me.MaximizeBox = True
             Me.MinimizeBox = True
         Else
@@ -61,16 +61,16 @@ Partial Public Class frmSupplier
             ' way to close.
             Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
             Me.Dock = DockStyle.Fill
-            Me.ItemPrint.Visible = False
-            Me.itemExport.Visible = False
-            Me.ItemSelect.Visible = False
+            Me.btnPrint.Visible = False
+            Me.btnExport.Visible = False
+            Me.btnSelect.Visible = False
             Me.MinimizeBox = False
             Me.MaximizeBox = False
             Me.ControlBox = False
         End If
 
         ' The screen opens with no supplier loaded and its inputs disabled.
-        txtSupplierID.Text = ""
+        txtSupID.Text = ""
         Call SetControlsEnabled(False)
         Me.dtpDate.Value = GetToDay()
     End Sub

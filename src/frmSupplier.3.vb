@@ -9,7 +9,7 @@ Partial Class frmSupplier
     ''' call gets.
     ''' </summary>
     Private Sub ConfigureSupplierGrid()
-        Dim supplierView As DevExpress.XtraGrid.Views.Grid.GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(dgvData))
+        Dim supplierView As DevExpress.XtraGrid.Views.Grid.GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(grdSupplier))
         SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139548)))
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = supplierView
         ' A stored integer becomes a flag by "<> 0", so any nonzero value, not just 1, turns the
@@ -18,8 +18,8 @@ Partial Class frmSupplier
         Holder006.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(139556) <> 0)
         SupplierHolder.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(139560) <> 0)
         TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(139564) <> 0)
-        ' Everything from here applies to GridView1, not to the view taken from dgvData.
-        Dim deletedView As DevExpress.XtraGrid.Views.Grid.GridView = GridView1
+        ' Everything from here applies to GridView2, not to the view taken from grdSupplier.
+        Dim deletedView As DevExpress.XtraGrid.Views.Grid.GridView = GridView2
         AutoWidthSetter.Invoke(deletedView, ResourceReader.ReadInt32(139568))
         ImportReader.Invoke(deletedView, ResourceReader.ReadInt32(139572))
         ' All fonts share the family from string 538. They differ only in the size read here and,

@@ -10,18 +10,18 @@ Partial Public Class frmSupplier
         modProgressBar.DisplayProgress()
         strsql = SqlSupplier
         If CtrlSearch Then
-            Dim MySearch As String = InputBox(RS(32) & " " & cDeleteUnderline(GridView1.Columns(ColSelected).Caption))
+            Dim MySearch As String = InputBox(RS(32) & " " & cDeleteUnderline(DG.Columns(ColSelected).Caption))
             ' An empty answer, which is also what Cancel gives, adds neither a WHERE nor an ORDER
             ' BY, so the full list loads unsorted.
             If Not MySearch = String.Empty Then
                 If ColSelected = 3 Then
                     ' Column 3 matches only at the start of the trimmed text; other columns match
                     ' anywhere. Doubling quotes keeps the input inside the SQL literal.
-                    strsql += " WHERE " & cDeleteUnderline(GridView1.Columns(ColSelected).Name) & " LIKE '" & MySearch.Trim.Replace("'", "''") & "%'"
+                    strsql += " WHERE " & cDeleteUnderline(DG.Columns(ColSelected).Name) & " LIKE '" & MySearch.Trim.Replace("'", "''") & "%'"
                 Else
-                strsql += " WHERE " & cDeleteUnderline(GridView1.Columns(ColSelected).Name) & " LIKE '%" & MySearch.Replace("'", "''") & "%'"
+                strsql += " WHERE " & cDeleteUnderline(DG.Columns(ColSelected).Name) & " LIKE '%" & MySearch.Replace("'", "''") & "%'"
                 End If
-                strsql += "ORDER BY " & cNameTableStock & "." & cDeleteUnderline(GridView1.Columns(ColSelected).Name)
+                strsql += "ORDER BY " & cNameTableStock & "." & cDeleteUnderline(DG.Columns(ColSelected).Name)
             End If
         Else
             strsql += "ORDER BY " & gSupDefaultSort
@@ -29,8 +29,8 @@ Partial Public Class frmSupplier
         Ds = myDoSql.GetDataTable(strsql)
         Try
             ' Focus leaves the new-item row before the data source is replaced.
-            If GridView1.GridControl.MainView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                GridView1.GridControl.MainView.FocusedRowHandle = -1
+            If DG.GridControl.MainView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
+                DG.GridControl.MainView.FocusedRowHandle = -1
             End If
 
             GridView1.GridControl.DataSource = Ds
@@ -38,39 +38,39 @@ Partial Public Class frmSupplier
                 Case "Microsoft.Jet.OLEDB.4.0"
                     ' This number format is set only for the Jet provider; other providers keep
                     ' the grid default.
-                    GridView1.Columns("supriceall").DisplayFormat.FormatString = "0,000.00"
-                    GridView1.Columns("supriceall").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+                    DG.Columns("supriceall").DisplayFormat.FormatString = "0,000.00"
+                    DG.Columns("supriceall").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
             End Select
 
-            GridView1.Columns(0).VisibleIndex = -1
-            GridView1.Columns(supAllBook.ColumnName).VisibleIndex = -1
-            GridView1.Columns(supAddress.ColumnName).VisibleIndex = -1
-            GridView1.Columns(supDistrict.ColumnName).VisibleIndex = -1
-            GridView1.Columns(supState.ColumnName).VisibleIndex = -1
-            GridView1.Columns(supZip.ColumnName).VisibleIndex = -1
-            GridView1.Columns(supTel.ColumnName).VisibleIndex = -1
-            GridView1.Columns(supFax.ColumnName).VisibleIndex = -1
-            GridView1.Columns(supPrefix.ColumnName).VisibleIndex = -1
-            GridView1.Columns(supGroupDistinct.ColumnName).VisibleIndex = -1
+            DG.Columns(0).VisibleIndex = -1
+            DG.Columns(supAllBook.ColumnName).VisibleIndex = -1
+            DG.Columns(supAddress.ColumnName).VisibleIndex = -1
+            DG.Columns(supDistrict.ColumnName).VisibleIndex = -1
+            DG.Columns(supState.ColumnName).VisibleIndex = -1
+            DG.Columns(supZip.ColumnName).VisibleIndex = -1
+            DG.Columns(supTel.ColumnName).VisibleIndex = -1
+            DG.Columns(supFax.ColumnName).VisibleIndex = -1
+            DG.Columns(supPrefix.ColumnName).VisibleIndex = -1
+            DG.Columns(supGroupDistinct.ColumnName).VisibleIndex = -1
 
-            GridView1.Columns(1).Caption = RS(32) & " " & cDeleteUnderline(GridView1.Columns(1).Caption)
-            GridView1.Columns(2).Caption = RS(33) & " " & cDeleteUnderline(GridView1.Columns(2).Caption)
-            GridView1.Columns(3).Caption = RS(34) & " " & cDeleteUnderline(GridView1.Columns(3).Caption)
-            GridView1.Columns(4).Caption = RS(35) & " " & cDeleteUnderline(GridView1.Columns(4).Caption)
-            GridView1.Columns(5).Caption = RS(36) & " " & cDeleteUnderline(GridView1.Columns(5).Caption)
+            DG.Columns(1).Caption = RS(32) & " " & cDeleteUnderline(DG.Columns(1).Caption)
+            DG.Columns(2).Caption = RS(33) & " " & cDeleteUnderline(DG.Columns(2).Caption)
+            DG.Columns(3).Caption = RS(34) & " " & cDeleteUnderline(DG.Columns(3).Caption)
+            DG.Columns(4).Caption = RS(35) & " " & cDeleteUnderline(DG.Columns(4).Caption)
+            DG.Columns(5).Caption = RS(36) & " " & cDeleteUnderline(DG.Columns(5).Caption)
             If gSupWithAddress Then
                 ' Column 0 is hidden, so each column from 5 on shows one place left of its index;
                 ' column 5 goes to position 4. This shows again any hidden column at index 5 or
                 ' above.
-                For I = 5 To GridView1.Columns.Count - 1
-                    GridView1.Columns(I).VisibleIndex = I - 1
+                For I = 5 To DG.Columns.Count - 1
+                    DG.Columns(I).VisibleIndex = I - 1
                 Next
             End If
 
-            Me.GridView1.OptionsBehavior.Editable = False
+            Me.gvDg.OptionsBehavior.Editable = False
             GridView1.GridControl.Controls.Item(0).Controls.Item(4).Visible = False
 
-            GridView1.Refresh()
+            DG.Refresh()
             Me.Text = cDeleteUnderline(RS(31))
             myDoSql.DumpData()
         Catch ex2 As Exception

@@ -8,39 +8,39 @@ Partial Public Class frmSupplier
 
     Private Sub InitializeGridColumns()
         Dim column As GridColumn = SharedHolder129.Create()
-        CostCenters.Invoke(UnitHolder.Invoke(GridView1))
+        CostCenters.Invoke(UnitHolder.Invoke(BodyMasterView1))
 
         ' This first column gets the same string for both calls and skips SlotHolder145; every
         ' later block passes SlotHolder145 that same string and gives ProtectedSelfHolder090 a
         ' separate one.
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(232376))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232376))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(232376))
         ' CType from Integer to an enum does not check the value, so a stored number outside
         ' UnboundColumnType is accepted and kept as an undefined member.
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140044), DevExpress.Data.UnboundColumnType))
-        Dim columnIndex As Integer = Holder036.Invoke(UnitHolder.Invoke(GridView1), column)
+        Dim columnIndex As Integer = Holder036.Invoke(UnitHolder.Invoke(BodyMasterView1), column)
         ' Any nonzero stored value counts as True, so 2 or -1 behave the same as 1.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140048) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(232355))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232355))
         SlotHolder145.Invoke(column, StringTable2.GetString(232355))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(271471))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140052), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140056) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(232397))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232397))
         SlotHolder145.Invoke(column, StringTable2.GetString(232397))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(32590))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140060), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140064) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(232424))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232424))
         SlotHolder145.Invoke(column, StringTable2.GetString(232424))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(271514))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140068), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140072) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(174947))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(174947))
         SlotHolder145.Invoke(column, StringTable2.GetString(174947))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(12258))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140076), DevExpress.Data.UnboundColumnType))
@@ -55,13 +55,13 @@ Partial Public Class frmSupplier
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140088) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53461))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53461))
         SlotHolder145.Invoke(column, StringTable2.GetString(53461))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(67197))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140092), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140096) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53476))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53476))
         SlotHolder145.Invoke(column, StringTable2.GetString(53476))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(68393))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140100), DevExpress.Data.UnboundColumnType))
@@ -74,13 +74,13 @@ Partial Public Class frmSupplier
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140112) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53512))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53512))
         SlotHolder145.Invoke(column, StringTable2.GetString(53512))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44533))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140116), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140120) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(68412))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(68412))
         SlotHolder145.Invoke(column, StringTable2.GetString(68412))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44430))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140124), DevExpress.Data.UnboundColumnType))
@@ -93,13 +93,13 @@ Partial Public Class frmSupplier
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140136) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53590))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53590))
         SlotHolder145.Invoke(column, StringTable2.GetString(53590))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44375))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140140), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140144) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(GridView1), StringTable2.GetString(53628))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53628))
         SlotHolder145.Invoke(column, StringTable2.GetString(53628))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44755))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140148), DevExpress.Data.UnboundColumnType))
@@ -112,9 +112,9 @@ Partial Public Class frmSupplier
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140160) <> 0)
         End If
 
-        ' The settings below go to the view returned for dgvData, while the font and
-        ' layout settings that follow go to GridView1.
-        mainView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(dgvData))
+        ' The settings below go to the view returned for BodyGridControl, while the font and
+        ' layout settings that follow go to BodyMasterView1.
+        mainView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(BodyGridControl))
         SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140164)))
         view = mainView
         DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(140168) <> 0)
@@ -123,7 +123,7 @@ Partial Public Class frmSupplier
         TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(140180) <> 0)
         view = GridHolder4.Grid
 
-        masterView = GridView1
+        masterView = BodyMasterView1
         ' Every font in this method takes its family from string 538, so changing that one entry
         ' changes all of them. Only this call and the next two also take a stored FontStyle.
         Holder032.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140184), CType(ResourceReader.ReadInt32(140188), FontStyle)))

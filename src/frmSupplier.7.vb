@@ -13,26 +13,26 @@ Partial Public Class frmSupplier
     Inherits XtraForm
 
     Private Sub SaveButtonClick(sender As Object, e As EventArgs) Handles ItemSave.Click, btnLast.Click
-        If txtSupplierID.Text = "" Or String.IsNullOrWhiteSpace(txtSupplierID.Text) Or txtSupplierID.Text.Length = 0 Then
+        If txt_CodeSupplier.Text = "" Or String.IsNullOrWhiteSpace(txt_CodeSupplier.Text) Or txt_CodeSupplier.Text.Length = 0 Then
             MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            txtSupplierID.Focus()
-        ElseIf txtSupplierName.Text = "" Or String.IsNullOrWhiteSpace(txtSupplierName.Text) Or txtSupplierName.Text.Length = 0 Then
+            txt_CodeSupplier.Focus()
+        ElseIf txt_IntituleSupplier.Text = "" Or String.IsNullOrWhiteSpace(txt_IntituleSupplier.Text) Or txt_IntituleSupplier.Text.Length = 0 Then
             MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            txtSupplierName.Focus()
+            txt_IntituleSupplier.Focus()
         Else
-            If txtSupplierID.Text.ToUpper() <> UCase(txtSupplierID.Tag) Then
-                SqlText = "" & Trim(txtSupplierID.Text).Replace("'", "''") & ""
-                If _dataBase.CheckDuplicateID(SqlText) > 0 Then
-                    MessageBox.Show("" & Trim(txtSupplierID.Text) & "", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    txtSupplierID.Focus()
+            If txt_CodeSupplier.Text.ToUpper() <> UCase(txt_CodeSupplier.Tag) Then
+                SqlText = "" & Trim(txt_CodeSupplier.Text).Replace("'", "''") & ""
+                If _dataBase.CountRows(SqlText) > 0 Then
+                    MessageBox.Show("" & Trim(txt_CodeSupplier.Text) & "", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    txt_CodeSupplier.Focus()
                     Exit Sub
                 End If
             End If
-            If txtSupplierName.Text <> txtSupplierName.Tag Then
-                SqlText = "" & txtSupplierName.Text.Replace("'", "''") & ""
-                If _dataBase.DuplicateName(SqlText) Then
+            If txt_IntituleSupplier.Text <> txt_IntituleSupplier.Tag Then
+                SqlText = "" & txt_IntituleSupplier.Text.Replace("'", "''") & ""
+                If _dataBase.RecordExists(SqlText) Then
                     MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    txtSupplierName.Focus()
+                    txt_IntituleSupplier.Focus()
                     Exit Sub
                 End If
             End If

@@ -11,7 +11,7 @@ Partial Public Class frmSupplier
     Private _comboData As clsComboBoxData
 
     ''' <summary>
-    ''' Runs for each character typed. The key compared below moves focus to txtTelephone; any other key
+    ''' Runs for each character typed. The key compared below moves focus to txtPhone; any other key
     ''' is passed to StringDateHelpers.IsWeekendDay, and a True result rejects the character.
     ''' </summary>
     Private Sub ValidateSupplierKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPostCode.KeyPress
@@ -23,7 +23,7 @@ Partial Public Class frmSupplier
 
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141852) Then
             e.Handled = ResourceReader.ReadInt32(141856) <> 0
-            txtTelephone.Focus()
+            txtPhone.Focus()
         Else
             e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
         End If
@@ -33,7 +33,7 @@ Partial Public Class frmSupplier
         If e.KeyCode = ResourceReader.ReadInt32(141860) Then
             ' The save runs first, and the key is marked handled only after SaveSupplierClicked
             ' returns.
-            Me.SaveButtonClick(sender, e)
+            Me.SaveSupplierClicked(sender, e)
             e.Handled = ResourceReader.ReadInt32(141864) <> 0
         End If
     End Sub
@@ -49,13 +49,13 @@ Partial Public Class frmSupplier
             ' In this branch the old text is cleared before the list is reloaded, so stale text
             ' cannot stay in the box. The entry built from _pendingKey is then selected.
             If If(_isEditing, 1, 0) = ResourceReader.ReadInt32(141868) Then
-                cmbProvince.Text = String.Empty
-                clsMasters.SelectComboBoxData(_comboData, cmbProvince, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
+                cmbState.Text = String.Empty
+                clsMasters.SelectComboBoxData(_comboData, cmbState, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
                 ' The Long key is appended to the prefix as text.
                 stateName = StringTable2.GetString(277412) & _pendingKey
-                clsMasters.SelectComboBoxValue(_comboData, cmbProvince, stateName, StringTable2.GetString(53512))
+                clsMasters.SelectComboBoxValue(_comboData, cmbState, stateName, StringTable2.GetString(53512))
             Else
-                clsMasters.SelectComboBoxData(_comboData, cmbProvince, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
+                clsMasters.SelectComboBoxData(_comboData, cmbState, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
             End If
         End If
     End Sub
@@ -84,7 +84,7 @@ Partial Public Class frmSupplier
     Private Sub ValidateSecondFieldKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMobile.KeyPress
         If Asc(e.KeyChar) = ResourceReader.ReadInt32(141888) Then
             e.Handled = ResourceReader.ReadInt32(141892) <> 0
-            txtFacsimile.Focus()
+            txtFax.Focus()
         Else
             e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
         End If
@@ -150,7 +150,7 @@ Partial Public Class frmSupplier
     End Sub
 
     Private Sub OnFormInitialize(sender As Object, e As EventArgs) Handles Me.Load
-        dgvData.DataSource = LoadSuppliers(ResourceReader.ReadInt32(141944) <> 0, ResourceReader.ReadInt32(141948))
+        GridControl1.DataSource = LoadSuppliers(ResourceReader.ReadInt32(141944) <> 0, ResourceReader.ReadInt32(141948))
         InitializeGridColumns()
         mdlGeneral.InitializeControls(Me)
     End Sub
@@ -158,8 +158,8 @@ Partial Public Class frmSupplier
     Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs) Handles btnItemGroupSale.Click
         ' The columns are set up before the data is bound here. OnFormInitialize does it the other
         ' way round.
-        InitializeGridColumns()
-        dgvData.DataSource = LoadSuppliers(ResourceReader.ReadInt32(141952) <> 0, ResourceReader.ReadInt32(141956))
+        InitializeGridColumns2()
+        GridControl1.DataSource = LoadSupplierTable(ResourceReader.ReadInt32(141952) <> 0, ResourceReader.ReadInt32(141956))
         ' The fit runs after binding so column widths match the loaded rows.
         GridView1.BestFitColumns()
         GridView1.OptionsView.ShowFooter = ResourceReader.ReadInt32(141960) <> 0
@@ -182,8 +182,8 @@ Partial Public Class frmSupplier
         countColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
         Dim countGroupItem As GridGroupSummaryItem = GridView1.GroupSummary.Add(CType(ResourceReader.ReadInt32(141984), SummaryItemType), StringTable2.GetString(232355))
 
-        ItemPrint.Visible = ResourceReader.ReadInt32(141988) <> 0
-        itemExport.Visible = ResourceReader.ReadInt32(141992) <> 0
+        btnPrint.Visible = ResourceReader.ReadInt32(141988) <> 0
+        btnExport.Visible = ResourceReader.ReadInt32(141992) <> 0
     End Sub
 
 End Class
