@@ -12,7 +12,7 @@ Partial Public Class frmEmployee
 #Region "Export Employee"
     Private Sub ExportToExcel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportExcel.Click
 
-        If viewEmployee.RowCount = 0 Then
+        If gvEmployee.RowCount = 0 Then
         Else
             pnlCommands.Enabled = False
             Dim _sFileName As New SaveFileDialog()
@@ -20,7 +20,7 @@ Partial Public Class frmEmployee
                 With _sFileName
                     ' An .xls sheet holds at most 65,536 rows, so longer lists are offered only
                     ' .xlsx.
-                    If viewEmployee.RowCount < 65536 Then
+                    If gvEmployee.RowCount < 65536 Then
                         .Filter = "Excel 97-2003 Files|*.xls|Excel Files|*.xlsx"
                     Else
                         .Filter = "Excel Files|*.xlsx"
@@ -35,9 +35,9 @@ Partial Public Class frmEmployee
                     ' The format follows the chosen extension, case-insensitively; any name not
                     ' ending in .xlsx is written as .xls.
                     If String.Compare(Strings.Right(_sFileName.FileName, 5), ".xlsx", True) = 0 Then
-                        gridEmployee.ExportToXlsx(_sFileName.FileName) ' export the gridcontrol data to an excel file
+                        grdEmployee.ExportToXlsx(_sFileName.FileName) ' export the gridcontrol data to an excel file
                     Else
-                        gridEmployee.ExportToXls(_sFileName.FileName)
+                        grdEmployee.ExportToXls(_sFileName.FileName)
                     End If
                     ' This opens the file in whatever program Windows associates with its
                     ' extension.
@@ -45,7 +45,7 @@ Partial Public Class frmEmployee
                 End If
 
             Catch ex As Exception
-                MessageBox.Show(ex.Message, gMsgTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, gProjName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             ' This sits after the Try block, so the panel is re-enabled even when the export
             ' fails.
@@ -56,7 +56,7 @@ Partial Public Class frmEmployee
 
     Private Sub PrintGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintList.Click
 
-        If viewEmployee.RowCount = 0 Then
+        If gvEmployee.RowCount = 0 Then
         Else
             ' The commands are disabled so a second export cannot start while this one runs.
             pnlCommands.Enabled = False
@@ -74,10 +74,10 @@ Partial Public Class frmEmployee
 
             If _sFileName.ShowDialog() = DialogResult.OK Then ' If you opened the dialog and hit OK than continue
                 ' Columns keep their own widths instead of being squeezed to fit the page.
-                viewEmployee.OptionsPrint.AutoWidth = False
+                gvEmployee.OptionsPrint.AutoWidth = False
                 ps = New DevExpress.XtraPrinting.PrintingSystem() ' create the pdf engine
                 printableComponentLink1 = New DevExpress.XtraPrinting.PrintableComponentLink(ps) ' attach it to the link
-                printableComponentLink1.Component = gridEmployee ' add the GridControl whose layout will be exported
+                printableComponentLink1.Component = grdEmployee ' add the GridControl whose layout will be exported
                 ' The document must be built before ExportToPdf, or there is nothing to write.
                 printableComponentLink1.CreateDocument()
                 printableComponentLink1.PrintingSystem.ExportToPdf(_sFileName.FileName) 'export to pdf
@@ -90,22 +90,22 @@ Partial Public Class frmEmployee
 #End Region
 
     Private Sub ConfigureGridSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestore.Click
-        viewEmployee.RefreshData()
+        gvEmployee.RefreshData()
         ' Clearing first stops repeated calls from stacking duplicate group count items.
-        viewEmployee.GroupSummary.Clear()
+        gvEmployee.GroupSummary.Clear()
         ConfigureGridColumns()
-        gridEmployee.DataSource = LoadEmployeeTable(False, 0)
+        grdEmployee.DataSource = LoadEmployeeTable(False, 0)
         ' Show the footer and the group footers.
-        viewEmployee.OptionsView.ShowFooter = True
-        viewEmployee.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
+        gvEmployee.OptionsView.ShowFooter = True
+        gvEmployee.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
         ' Add a total count summary.
         Dim clID As GridColumn = New GridColumn()
         ' This runs after the data source is set, so the EmployeeID column exists.
-        clID = viewEmployee.Columns("EmployeeID")
+        clID = gvEmployee.Columns("EmployeeID")
         clID.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
         clID.SummaryItem.DisplayFormat = "{0}"
         ' Add a group summary item.
-        Dim groupItem As DevExpress.XtraGrid.GridGroupSummaryItem = viewEmployee.GroupSummary.Add(DevExpress.Data.SummaryItemType.Count, "EmployeeID")
+        Dim groupItem As DevExpress.XtraGrid.GridGroupSummaryItem = gvEmployee.GroupSummary.Add(DevExpress.Data.SummaryItemType.Count, "EmployeeID")
         ' After a reload no row is chosen, so Edit and Delete stay off until one is.
         btnEdit.Enabled = False
         btnDelete.Enabled = False

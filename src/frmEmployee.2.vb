@@ -19,7 +19,7 @@ Partial Public Class frmEmployee
             VesperHolder.Apply(Me, ResourceReader.ReadInt32(41632) <> 0)
             DrinkHolder.Apply(Me, ResourceReader.ReadInt32(41636) <> 0)
         End If
-        ModuleHolder.Apply(Me.lblCount, "")
+        ModuleHolder.Apply(Me.lblActive, "")
         Me.SetControlsEnabled(ResourceReader.ReadInt32(41640) <> 0)
         DiscountRule.Apply(Me.pnlHeader, YearEndHolder.Invoke())
     End Sub
@@ -40,19 +40,19 @@ Partial Public Class frmEmployee
                 ParamValue = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(41648))
                 ParamValue(ResourceReader.ReadInt32(41652)) = DatabaseModule.SqlText
                 ParamValue(ResourceReader.ReadInt32(41656)) = StringTable2.GetString(76885)
-                ParamValue(ResourceReader.ReadInt32(41660)) = Holder045.Apply(Me.txtCriteria1)
+                ParamValue(ResourceReader.ReadInt32(41660)) = Holder045.Apply(Me.ucCl1)
                 ParamValue(ResourceReader.ReadInt32(41664)) = StringTable2.GetString(76946)
-                ParamValue(ResourceReader.ReadInt32(41668)) = Holder045.Apply(Me.txtCriteria1)
+                ParamValue(ResourceReader.ReadInt32(41668)) = Holder045.Apply(Me.ucCl1)
                 ParamValue(ResourceReader.ReadInt32(41672)) = StringTable2.GetString(77007)
-                ParamValue(ResourceReader.ReadInt32(41676)) = Holder045.Apply(Me.txtCriteria1)
+                ParamValue(ResourceReader.ReadInt32(41676)) = Holder045.Apply(Me.ucCl1)
                 ParamValue(ResourceReader.ReadInt32(41680)) = StringTable2.GetString(77068)
-                ParamValue(ResourceReader.ReadInt32(41684)) = Holder045.Apply(Me.txtCriteria1)
+                ParamValue(ResourceReader.ReadInt32(41684)) = Holder045.Apply(Me.ucCl1)
                 ParamValue(ResourceReader.ReadInt32(41688)) = StringTable2.GetString(77133)
-                ParamValue(ResourceReader.ReadInt32(41692)) = Holder045.Apply(Me.txtCriteria1)
+                ParamValue(ResourceReader.ReadInt32(41692)) = Holder045.Apply(Me.ucCl1)
                 ParamValue(ResourceReader.ReadInt32(41696)) = StringTable2.GetString(77182)
-                ParamValue(ResourceReader.ReadInt32(41700)) = Holder045.Apply(Me.txtCriteria1)
+                ParamValue(ResourceReader.ReadInt32(41700)) = Holder045.Apply(Me.ucCl1)
                 ParamValue(ResourceReader.ReadInt32(41704)) = StringTable2.GetString(69425)
-                ParamValue(ResourceReader.ReadInt32(41708)) = Holder045.Apply(Me.txtCriteria1)
+                ParamValue(ResourceReader.ReadInt32(41708)) = Holder045.Apply(Me.ucCl1)
                 ParamValue(ResourceReader.ReadInt32(41712)) = StringTable2.GetString(77229)
                 DatabaseModule.SqlText = SharedHolder031.Invoke(ParamValue)
             Else
@@ -68,13 +68,13 @@ Partial Public Class frmEmployee
             Reader = ProtectedSelfHolder095.Apply(DatabaseModule.Command)
             Dta = SelfHolder137.Invoke()
             PasswordPolicy.Apply(Dta, Reader)
-            GridBinder.Apply(Me.gridEmployee, Dta)
-            Dim CountLabel As Label = Me.lblCount
+            GridBinder.Apply(Me.gridEmployees, Dta)
+            Dim CountLabel As Label = Me.lblActive
             Dim CountPrefix As String = StringTable2.GetString(29531)
             RowCount = DiscountRules.Apply(CommentHolder.Apply(Dta))
             ModuleHolder.Apply(CountLabel, InstanceHolder095.Invoke(CountPrefix, SelfHolder062.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             InstanceHolder062.Apply(Dta)
-            GridView1 = Me.viewEmployee
+            GridView1 = Me.EmployeeView
             ProtectedSelfHolder090.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41720)), StringTable2.GetString(11660))
             ReceiptPrinter2.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41724)), ResourceReader.ReadInt32(41728) <> 0)
             ProtectedSelfHolder090.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41732)), StringTable2.GetString(43537))
@@ -88,6 +88,6 @@ Partial Public Class frmEmployee
         Catch ex As Exception
             Dim AnswerData As System.Windows.Forms.DialogResult = CashDrawerLog.Invoke(ConsignmentHolder.Apply(ex))
         End Try
-        Holder114.Apply(Me.txtCriteria1)
+        Holder114.Apply(Me.ucCl1)
     End Sub
 End Class

@@ -13,7 +13,7 @@ Partial Public Class frmEmployee
         Dim count As Long
         If IsSearch Then
             If id_Employee = 1 Then
-                Dim searchText As String = Replace(txtCriteria1.Text, "'", "''")
+                Dim searchText As String = Replace(txtSearch.Text, "'", "''")
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(76885) & searchText & StringTable2.GetString(76946) & searchText & StringTable2.GetString(77007) & searchText & StringTable2.GetString(77068) & searchText & StringTable2.GetString(77133) & searchText & StringTable2.GetString(77182) & searchText & StringTable2.GetString(69425) & searchText & StringTable2.GetString(77229)
             Else
                 DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(77322) & CStr(id_Employee) & StringTable2.GetString(77371)
@@ -40,8 +40,8 @@ Partial Public Class frmEmployee
         End While
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
-        txtCriteria1.Text = ""
-        txtCriteria1.Focus()
+        txtSearch.Text = ""
+        txtSearch.Focus()
         lblCount.Text = StringTable2.GetString(29531) & CStr(count) & StringTable2.GetString(29550)
         Return _employeeTable
     End Function

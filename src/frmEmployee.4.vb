@@ -4,7 +4,7 @@ Partial Class frmEmployee
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub ConfigureGridLayout()
-        Dim mainView As DevExpress.XtraGrid.Views.Grid.GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(Me.gridEmployee))
+        Dim mainView As DevExpress.XtraGrid.Views.Grid.GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(Me.grdEmployee))
         ' All fonts in this method take their family name from string entry 538, so changing that
         ' entry changes every font on both views.
         SlotHolder068.Execute(SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41856)))
@@ -17,7 +17,7 @@ Partial Class frmEmployee
         SupplierHolder.Invoke(AppointmentHolder.Invoke(target), ResourceReader.ReadInt32(41868) <> 0)
         TableOrders.Invoke(AppointmentHolder.Invoke(target), ResourceReader.ReadInt32(41872) <> 0)
         target = GridHolder4.Grid
-        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Me.viewEmployee
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Me.gvEmployee
         ' The stored integer is cast to FontStyle flags, so it can combine several styles.
         Holder032.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41876), CType(ResourceReader.ReadInt32(41880), FontStyle)))
         AutoWidthSetter.Invoke(view, ResourceReader.ReadInt32(41884))

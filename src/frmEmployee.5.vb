@@ -25,40 +25,40 @@ Partial Public Class frmEmployee
     ''' </summary>
     Private Sub ConfigureGridColumns()
         Dim column As GridColumn = SharedHolder129.Create()
-        CostCenters.Invoke(UnitHolder.Invoke(Me.viewEmployee))
+        CostCenters.Invoke(UnitHolder.Invoke(Me.gvEmployee))
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.viewEmployee), StringTable2.GetString(11660))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11660))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(11660))
         ' CType from Integer to an enum does not check the value, so an undefined number reaches
         ' the column unchanged rather than failing here. The same holds for the HorzAlignment,
         ' WordWrap, DefaultBoolean, DrawFocusRectStyle and GroupFooterShowMode casts below.
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41960), DevExpress.Data.UnboundColumnType))
-        Dim index1 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.viewEmployee), column)
+        Dim index1 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ' Any nonzero stored value turns the flag on; only zero gives False.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41964) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.viewEmployee), StringTable2.GetString(77712))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77712))
         SlotHolder145.Invoke(column, StringTable2.GetString(77712))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(43537))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41968), DevExpress.Data.UnboundColumnType))
-        Dim index2 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.viewEmployee), column)
+        Dim index2 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41972) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.viewEmployee), StringTable2.GetString(11681))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11681))
         SlotHolder145.Invoke(column, StringTable2.GetString(11681))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(75849))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41976), DevExpress.Data.UnboundColumnType))
-        Dim index3 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.viewEmployee), column)
+        Dim index3 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41980) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.viewEmployee), StringTable2.GetString(77570))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77570))
         SlotHolder145.Invoke(column, StringTable2.GetString(77570))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(75912))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41984), DevExpress.Data.UnboundColumnType))
-        Dim index4 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.viewEmployee), column)
+        Dim index4 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41988) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.viewEmployee), StringTable2.GetString(77595))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77595))
         SlotHolder145.Invoke(column, StringTable2.GetString(77595))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(77733))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41992), DevExpress.Data.UnboundColumnType))
@@ -66,21 +66,21 @@ Partial Public Class frmEmployee
         ' once through Holder095. The other columns keep their default alignment.
         ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder57.Invoke(column)), CType(ResourceReader.ReadInt32(41996), HorzAlignment))
         ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder095.Invoke(column)), CType(ResourceReader.ReadInt32(42000), HorzAlignment))
-        Dim index5 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.viewEmployee), column)
+        Dim index5 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(42004) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.viewEmployee), StringTable2.GetString(77608))
+        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77608))
         SlotHolder145.Invoke(column, StringTable2.GetString(77608))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(77619))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(42008), DevExpress.Data.UnboundColumnType))
         ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder57.Invoke(column)), CType(ResourceReader.ReadInt32(42012), HorzAlignment))
         ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder095.Invoke(column)), CType(ResourceReader.ReadInt32(42016), HorzAlignment))
-        Dim index6 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.viewEmployee), column)
+        Dim index6 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(42020) <> 0)
 
-        ' This view comes from gridEmployee and is set up here, apart from viewEmployee, which is set
+        ' This view comes from gcEmployee and is set up here, apart from gvEmployee, which is set
         ' up below.
-        Dim mainView As GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(Me.gridEmployee))
+        Dim mainView As GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(Me.gcEmployee))
         SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42024)))
         Dim view As GridView = mainView
         DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(42028) <> 0)
@@ -89,7 +89,7 @@ Partial Public Class frmEmployee
         TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(42040) <> 0)
         view = GridHolder4.Grid
 
-        Dim gridView As GridView = Me.viewEmployee
+        Dim gridView As GridView = Me.gvEmployee
         ' Every font in this method uses the family from StringTable2 entry 538, so that one entry
         ' sets the typeface of the whole list. Sizes come from ReadSingle and styles from
         ' ReadInt32.

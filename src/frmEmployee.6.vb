@@ -32,15 +32,15 @@ Partial Public Class frmEmployee
             lstrInstructions(ResourceReader.ReadInt32(42272)) = StringTable2.GetString(79052)
             lstrInstructions(ResourceReader.ReadInt32(42276)) = SelfHolder007.InvokeStatic(_employeeId)
             lstrInstructions(ResourceReader.ReadInt32(42280)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42284)) = Holder045.Invoke(txtEmployeeLastName)
+            lstrInstructions(ResourceReader.ReadInt32(42284)) = Holder045.Invoke(txtEmployeeName)
             lstrInstructions(ResourceReader.ReadInt32(42288)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42292)) = Holder045.Invoke(txtEmployeeAddress)
+            lstrInstructions(ResourceReader.ReadInt32(42292)) = Holder045.Invoke(txtAddress)
             lstrInstructions(ResourceReader.ReadInt32(42296)) = StringTable2.GetString(22676)
             lstrInstructions(ResourceReader.ReadInt32(42300)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cboDepartment, StringTable2.GetString(78546), StringTable2.GetString(77570), StringTable2.GetString(78569)))
             lstrInstructions(ResourceReader.ReadInt32(42304)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42308)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cbEmployeeRole, StringTable2.GetString(78590), StringTable2.GetString(77640), StringTable2.GetString(78617)))
+            lstrInstructions(ResourceReader.ReadInt32(42308)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cboDesignation, StringTable2.GetString(78590), StringTable2.GetString(77640), StringTable2.GetString(78617)))
             lstrInstructions(ResourceReader.ReadInt32(42312)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42316)) = Holder045.Invoke(txtEmployeePhone)
+            lstrInstructions(ResourceReader.ReadInt32(42316)) = Holder045.Invoke(txtPhone)
             lstrInstructions(ResourceReader.ReadInt32(42320)) = StringTable2.GetString(22676)
             lstrInstructions(ResourceReader.ReadInt32(42324)) = Holder045.Invoke(txtMobile)
             lstrInstructions(ResourceReader.ReadInt32(42328)) = StringTable2.GetString(22676)
@@ -59,15 +59,15 @@ Partial Public Class frmEmployee
         Else
             lstrInstructions = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(42372))
             lstrInstructions(ResourceReader.ReadInt32(42376)) = StringTable2.GetString(79394)
-            lstrInstructions(ResourceReader.ReadInt32(42380)) = Holder045.Invoke(txtEmployeeLastName)
+            lstrInstructions(ResourceReader.ReadInt32(42380)) = Holder045.Invoke(txtEmployeeName)
             lstrInstructions(ResourceReader.ReadInt32(42384)) = StringTable2.GetString(79471)
-            lstrInstructions(ResourceReader.ReadInt32(42388)) = Holder045.Invoke(txtEmployeeAddress)
+            lstrInstructions(ResourceReader.ReadInt32(42388)) = Holder045.Invoke(txtAddress)
             lstrInstructions(ResourceReader.ReadInt32(42392)) = StringTable2.GetString(79512)
             lstrInstructions(ResourceReader.ReadInt32(42396)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cboDepartment, StringTable2.GetString(78546), StringTable2.GetString(77570), StringTable2.GetString(78569)))
             lstrInstructions(ResourceReader.ReadInt32(42400)) = StringTable2.GetString(79547)
-            lstrInstructions(ResourceReader.ReadInt32(42404)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cbEmployeeRole, StringTable2.GetString(78590), StringTable2.GetString(77640), StringTable2.GetString(78617)))
+            lstrInstructions(ResourceReader.ReadInt32(42404)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cboDesignation, StringTable2.GetString(78590), StringTable2.GetString(77640), StringTable2.GetString(78617)))
             lstrInstructions(ResourceReader.ReadInt32(42408)) = StringTable2.GetString(79584)
-            lstrInstructions(ResourceReader.ReadInt32(42412)) = Holder045.Invoke(txtEmployeePhone)
+            lstrInstructions(ResourceReader.ReadInt32(42412)) = Holder045.Invoke(txtPhone)
             lstrInstructions(ResourceReader.ReadInt32(42416)) = StringTable2.GetString(79611)
             lstrInstructions(ResourceReader.ReadInt32(42420)) = Holder045.Invoke(txtMobile)
             lstrInstructions(ResourceReader.ReadInt32(42424)) = StringTable2.GetString(79638)
@@ -83,12 +83,12 @@ Partial Public Class frmEmployee
         End If
 
         If ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText) Then
-            Dim lResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SavedMessage)
+            Dim lResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Message)
         End If
 
         AppearanceHelper.Invoke(cboDepartment, ResourceReader.ReadInt32(42460))
-        AppearanceHelper.Invoke(cbEmployeeRole, ResourceReader.ReadInt32(42464))
-        GridBinder.Invoke(gridEmployee, LoadEmployeeTable(ResourceReader.ReadInt32(42468) <> 0, _employeeId))
+        AppearanceHelper.Invoke(cboDesignation, ResourceReader.ReadInt32(42464))
+        GridBinder.Invoke(grdEmployees, LoadEmployeeTable(ResourceReader.ReadInt32(42468) <> 0, _employeeId))
         ConfigureGridColumns()
         SetControlsEnabled(ResourceReader.ReadInt32(42472) <> 0)
         Holder029.Invoke(btnSave, ResourceReader.ReadInt32(42476) <> 0)
@@ -98,16 +98,16 @@ Partial Public Class frmEmployee
 
     Private Sub ConfigureGridSummary(sender As Object, e As EventArgs) Handles btnResetSearch.Click
         ConfigureGridColumns()
-        GridBinder.Invoke(gridEmployee, LoadEmployeeTable(ResourceReader.ReadInt32(42484) <> 0, ResourceReader.ReadInt32(42488)))
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(viewEmployee), ResourceReader.ReadInt32(42492) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(viewEmployee), CType(ResourceReader.ReadInt32(42496), GroupFooterShowMode))
+        GridBinder.Invoke(grdEmployees, LoadEmployeeTable(ResourceReader.ReadInt32(42484) <> 0, ResourceReader.ReadInt32(42488)))
+        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(gvEmployees), ResourceReader.ReadInt32(42492) <> 0)
+        Holder055.Invoke(ProtectedSelfHolder123.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42496), GroupFooterShowMode))
 
         Dim lcolAmount As GridColumn = SharedHolder129.InvokeStatic()
-        lcolAmount = CypressHolder.Invoke(UnitHolder.Invoke(viewEmployee), StringTable2.GetString(77712))
+        lcolAmount = CypressHolder.Invoke(UnitHolder.Invoke(gvEmployees), StringTable2.GetString(77712))
         SummaryTypeSetter.Invoke(Holder003.Invoke(lcolAmount), CType(ResourceReader.ReadInt32(42500), SummaryItemType))
         ScheduleHolder.Invoke(Holder003.Invoke(lcolAmount), StringTable2.GetString(31559))
 
-        Dim lobjGroupSummary As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(viewEmployee), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
+        Dim lobjGroupSummary As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
     End Sub
 
 #End Region

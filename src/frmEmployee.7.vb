@@ -4,19 +4,19 @@ Partial Public Class frmEmployee
     Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCriteria1.KeyPress
         ' Or, not OrElse, so both checks on the search text always run. When either holds, the key
         ' is ignored and the grid is left as it is.
-        Dim result As Boolean = Support.SlotHolder106.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtCriteria1)), "", Support.ResourceReader.ReadInt32(42508) <> 0) = Support.ResourceReader.ReadInt32(42512) Or Support.EmptyStringCheck.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtCriteria1))) = Support.ResourceReader.ReadInt32(42516)
+        Dim result As Boolean = Support.SlotHolder106.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtSearch)), "", Support.ResourceReader.ReadInt32(42508) <> 0) = Support.ResourceReader.ReadInt32(42512) Or Support.EmptyStringCheck.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtSearch))) = Support.ResourceReader.ReadInt32(42516)
         If Not result Then
             result = Support.InstanceHolder023.Invoke(e) = Support.ResourceReader.ReadInt32(42520)
             If result Then
                 Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(42524) <> 0)
                 ' The three replacements are applied in turn, each to the text left by the one
                 ' before, and each swaps its match for an empty string.
-                Support.SlotHolder075.Invoke(txtCriteria1, Support.FiscalYearHolder.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtCriteria1)), Support.StringTable2.GetString(232), "", Support.ResourceReader.ReadInt32(42528), Support.ResourceReader.ReadInt32(42532), CType(Support.ResourceReader.ReadInt32(42536), CompareMethod)))
-                Support.SlotHolder075.Invoke(txtCriteria1, Support.FiscalYearHolder.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtCriteria1)), Support.StringTable2.GetString(10647), "", Support.ResourceReader.ReadInt32(42540), Support.ResourceReader.ReadInt32(42544), CType(Support.ResourceReader.ReadInt32(42548), CompareMethod)))
-                Support.SlotHolder075.Invoke(txtCriteria1, Support.FiscalYearHolder.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtCriteria1)), Support.StringTable2.GetString(10650), "", Support.ResourceReader.ReadInt32(42552), Support.ResourceReader.ReadInt32(42556), CType(Support.ResourceReader.ReadInt32(42560), CompareMethod)))
+                Support.SlotHolder075.Invoke(txtSearch, Support.FiscalYearHolder.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtSearch)), Support.StringTable2.GetString(232), "", Support.ResourceReader.ReadInt32(42528), Support.ResourceReader.ReadInt32(42532), CType(Support.ResourceReader.ReadInt32(42536), CompareMethod)))
+                Support.SlotHolder075.Invoke(txtSearch, Support.FiscalYearHolder.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtSearch)), Support.StringTable2.GetString(10647), "", Support.ResourceReader.ReadInt32(42540), Support.ResourceReader.ReadInt32(42544), CType(Support.ResourceReader.ReadInt32(42548), CompareMethod)))
+                Support.SlotHolder075.Invoke(txtSearch, Support.FiscalYearHolder.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtSearch)), Support.StringTable2.GetString(10650), "", Support.ResourceReader.ReadInt32(42552), Support.ResourceReader.ReadInt32(42556), CType(Support.ResourceReader.ReadInt32(42560), CompareMethod)))
                 ' The grid is rebound before the columns are configured, so the column setup
                 ' always applies to the newly loaded table.
-                Support.GridBinder.Invoke(gridEmployee, LoadEmployeeTable(Support.ResourceReader.ReadInt32(42564) <> 0, Support.ResourceReader.ReadInt32(42568)))
+                Support.GridBinder.Invoke(grdEmployees, LoadEmployeeTable(Support.ResourceReader.ReadInt32(42564) <> 0, Support.ResourceReader.ReadInt32(42568)))
                 ConfigureGridColumns()
             End If
         End If
@@ -35,7 +35,7 @@ Partial Public Class frmEmployee
         ' Without auto-numbering the number box is cleared, and the call after the If still runs
         ' in both cases.
         If flag Then
-            Support.DatabaseModule.SqlText = Support.DayHolder.Run(Support.StringTable2.GetString(18980), Support.SelfHolder007.Run(Support.RecordStore.Defaults.CompanyId))
+            Support.DatabaseModule.SqlText = Support.DayHolder.Run(Support.StringTable2.GetString(18980), Support.SelfHolder007.Run(Support.RecordStore.Defaults.ActiveId))
             table = Support.DataAccess.Invoke(_dataBase, Support.DatabaseModule.SqlText, Support.StringTable2.GetString(53684), Support.StringTable2.GetString(53893), Support.StringTable2.GetString(54088), Support.StringTable2.GetString(54366))
             numberPrefix = Support.SelfHolder134.Invoke(Support.SlotHolder122.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42572)), Support.ResourceReader.ReadInt32(42576)))
             ' The separator and the year part start empty, so a disabled option simply drops out
@@ -92,50 +92,50 @@ Partial Public Class frmEmployee
         SetControlsEnabled(Support.ResourceReader.ReadInt32(42636) <> 0)
         Support.Holder029.Invoke(chkAutoNumber, Support.ResourceReader.ReadInt32(42640) <> 0)
         Support.SlotHolder052.Invoke(chkAutoNumber, Support.ResourceReader.ReadInt32(42644) <> 0)
-        Support.ComboBoxLoader.Invoke(_comboBoxData, cboDepartment, Support.StringTable2.GetString(78546), Support.StringTable2.GetString(77570), Support.StringTable2.GetString(78569))
-        Support.ComboBoxLoader.Invoke(_comboBoxData, cbEmployeeRole, Support.StringTable2.GetString(78590), Support.StringTable2.GetString(77640), Support.StringTable2.GetString(78617))
+        Support.ComboBoxLoader.Invoke(_comboBoxData, cboList1, Support.StringTable2.GetString(78546), Support.StringTable2.GetString(77570), Support.StringTable2.GetString(78569))
+        Support.ComboBoxLoader.Invoke(_comboBoxData, cboList2, Support.StringTable2.GetString(78590), Support.StringTable2.GetString(77640), Support.StringTable2.GetString(78617))
         Support.Holder043.Invoke(txtEmployeeNumber)
     End Sub
 
     Private Sub SetControlsEnabled(ByVal enabled As Boolean)
-        Support.ExtraCharges.Invoke(btnSave, enabled)
-        Support.ExtraCharges.Invoke(btnCancel, enabled)
+        Support.ExtraCharges.Invoke(btnAction1, enabled)
+        Support.ExtraCharges.Invoke(btnAction2, enabled)
         ' Buttons 3 to 7 compare the flag with stored values, so they need not follow buttons 1
         ' and 2.
-        Support.ExtraCharges.Invoke(btnAdd, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42648))
-        Support.ExtraCharges.Invoke(btnEdit, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42652))
-        Support.ExtraCharges.Invoke(btnDelete, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42656))
-        Support.ExtraCharges.Invoke(btnPrint, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42660))
-        Support.ExtraCharges.Invoke(btnClose, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42664))
+        Support.ExtraCharges.Invoke(btnAction3, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42648))
+        Support.ExtraCharges.Invoke(btnAction4, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42652))
+        Support.ExtraCharges.Invoke(btnAction5, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42656))
+        Support.ExtraCharges.Invoke(btnAction6, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42660))
+        Support.ExtraCharges.Invoke(btnAction7, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42664))
         ' In one state the entry fields are cleared and both lists restyled before any enable flag
         ' is set, and the other state only sets the flags.
         If If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42668) Then
             Support.SlotHolder075.Invoke(txtEmployeeNumber, "")
-            Support.SlotHolder075.Invoke(txtEmployeeLastName, "")
-            Support.SlotHolder075.Invoke(txtEmployeeAddress, "")
-            Support.SlotHolder075.Invoke(txtEmployeePhone, "")
-            Support.Holder114.Invoke(txtMobile)
-            Support.AppearanceHelper.Invoke(cboDepartment, Support.ResourceReader.ReadInt32(42672))
-            Support.AppearanceHelper.Invoke(cbEmployeeRole, Support.ResourceReader.ReadInt32(42676))
+            Support.SlotHolder075.Invoke(txtField2, "")
+            Support.SlotHolder075.Invoke(txtField3, "")
+            Support.SlotHolder075.Invoke(txtField4, "")
+            Support.Holder114.Invoke(ctlField5)
+            Support.AppearanceHelper.Invoke(cboList1, Support.ResourceReader.ReadInt32(42672))
+            Support.AppearanceHelper.Invoke(cboList2, Support.ResourceReader.ReadInt32(42676))
             Support.Holder029.Invoke(txtEmployeeNumber, Support.ResourceReader.ReadInt32(42680) <> 0)
-            Support.Holder029.Invoke(txtEmployeeLastName, Support.ResourceReader.ReadInt32(42684) <> 0)
-            Support.Holder029.Invoke(txtEmployeeAddress, Support.ResourceReader.ReadInt32(42688) <> 0)
-            Support.Holder029.Invoke(txtEmployeePhone, Support.ResourceReader.ReadInt32(42692) <> 0)
-            Support.Holder029.Invoke(txtMobile, Support.ResourceReader.ReadInt32(42696) <> 0)
-            Support.Holder029.Invoke(cboDepartment, Support.ResourceReader.ReadInt32(42700) <> 0)
-            Support.Holder029.Invoke(cbEmployeeRole, Support.ResourceReader.ReadInt32(42704) <> 0)
-            Support.Holder029.Invoke(txtSalary, Support.ResourceReader.ReadInt32(42708) <> 0)
-            Support.Holder029.Invoke(txtEmployeeEmail, Support.ResourceReader.ReadInt32(42712) <> 0)
+            Support.Holder029.Invoke(txtField2, Support.ResourceReader.ReadInt32(42684) <> 0)
+            Support.Holder029.Invoke(txtField3, Support.ResourceReader.ReadInt32(42688) <> 0)
+            Support.Holder029.Invoke(txtField4, Support.ResourceReader.ReadInt32(42692) <> 0)
+            Support.Holder029.Invoke(ctlField5, Support.ResourceReader.ReadInt32(42696) <> 0)
+            Support.Holder029.Invoke(cboList1, Support.ResourceReader.ReadInt32(42700) <> 0)
+            Support.Holder029.Invoke(cboList2, Support.ResourceReader.ReadInt32(42704) <> 0)
+            Support.Holder029.Invoke(ctlField6, Support.ResourceReader.ReadInt32(42708) <> 0)
+            Support.Holder029.Invoke(ctlField7, Support.ResourceReader.ReadInt32(42712) <> 0)
         Else
             Support.Holder029.Invoke(txtEmployeeNumber, Support.ResourceReader.ReadInt32(42716) <> 0)
-            Support.Holder029.Invoke(txtEmployeeLastName, Support.ResourceReader.ReadInt32(42720) <> 0)
-            Support.Holder029.Invoke(txtEmployeeAddress, Support.ResourceReader.ReadInt32(42724) <> 0)
-            Support.Holder029.Invoke(txtEmployeePhone, Support.ResourceReader.ReadInt32(42728) <> 0)
-            Support.Holder029.Invoke(txtMobile, Support.ResourceReader.ReadInt32(42732) <> 0)
-            Support.Holder029.Invoke(cboDepartment, Support.ResourceReader.ReadInt32(42736) <> 0)
-            Support.Holder029.Invoke(cbEmployeeRole, Support.ResourceReader.ReadInt32(42740) <> 0)
-            Support.Holder029.Invoke(txtSalary, Support.ResourceReader.ReadInt32(42744) <> 0)
-            Support.Holder029.Invoke(txtEmployeeEmail, Support.ResourceReader.ReadInt32(42748) <> 0)
+            Support.Holder029.Invoke(txtField2, Support.ResourceReader.ReadInt32(42720) <> 0)
+            Support.Holder029.Invoke(txtField3, Support.ResourceReader.ReadInt32(42724) <> 0)
+            Support.Holder029.Invoke(txtField4, Support.ResourceReader.ReadInt32(42728) <> 0)
+            Support.Holder029.Invoke(ctlField5, Support.ResourceReader.ReadInt32(42732) <> 0)
+            Support.Holder029.Invoke(cboList1, Support.ResourceReader.ReadInt32(42736) <> 0)
+            Support.Holder029.Invoke(cboList2, Support.ResourceReader.ReadInt32(42740) <> 0)
+            Support.Holder029.Invoke(ctlField6, Support.ResourceReader.ReadInt32(42744) <> 0)
+            Support.Holder029.Invoke(ctlField7, Support.ResourceReader.ReadInt32(42748) <> 0)
         End If
     End Sub
 

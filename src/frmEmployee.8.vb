@@ -69,9 +69,9 @@ Partial Public Class frmEmployee
         ' When the grid-view check matches the read value, nothing happens and the window stays
         ' open. Otherwise a value from the focused row is stored before closing, so code that
         ' reads DatabaseModule.UserName after the window shuts sees the chosen employee.
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(gridEmployee))) = ResourceReader.ReadInt32(42976) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
         Else
-            DatabaseModule.UserName = SharedHolder062.Execute(Holder067.Invoke(viewEmployee, ProtectedSelfHolder115.Invoke(viewEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
+            DatabaseModule.UserName = SharedHolder062.Execute(Holder067.Invoke(gvEmployee, ProtectedSelfHolder115.Invoke(gvEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
             FormCloser.Invoke(Me)
         End If
     End Sub
@@ -84,19 +84,19 @@ Partial Public Class frmEmployee
         Else
             ' Binding comes first, then columns, refresh and group settings. The summaries below
             ' rely on columns that already exist.
-            GridBinder.Invoke(gridEmployee, LoadEmployeeTable(CByte(ResourceReader.ReadInt32(42988)), AppFlags.CurrentMode))
+            GridBinder.Invoke(grdEmployee, BuildEmployeeTable(CByte(ResourceReader.ReadInt32(42988)), AppFlags.CurrentMode))
             ConfigureGridColumns2()
             ProtectedSelfHolder094.Invoke(Me)
-            GridRefresher.Invoke(viewEmployee)
-            CostCenters.Invoke(QuantityRounder.Invoke(viewEmployee))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(viewEmployee), CType(ResourceReader.ReadInt32(42992), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
+            GridRefresher.Invoke(gvEmployee)
+            CostCenters.Invoke(QuantityRounder.Invoke(gvEmployee))
+            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gvEmployee), CType(ResourceReader.ReadInt32(42992), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             ' This summary sets only a field name and a summary type, with no display format and
             ' no column to show under.
             Dim mGrpSummaryComm As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Execute()
             Holder084.Invoke(mGrpSummaryComm, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(mGrpSummaryComm, CType(ResourceReader.ReadInt32(42996), DevExpress.Data.SummaryItemType))
-            Dim mCount0 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(viewEmployee), mGrpSummaryComm)
+            Dim mCount0 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummaryComm)
 
             Dim mGrpSummary As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Execute()
             Holder084.Invoke(mGrpSummary, StringTable2.GetString(27584))
@@ -104,8 +104,8 @@ Partial Public Class frmEmployee
             ScheduleHolder.Invoke(mGrpSummary, StringTable2.GetString(31930))
             ' The column is looked up by the same string-table entry that names the summary's
             ' field.
-            QuarryHolder.Invoke(mGrpSummary, CypressHolder.Invoke(UnitHolder.Invoke(viewEmployee), StringTable2.GetString(27584)))
-            Dim mCount As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(viewEmployee), mGrpSummary)
+            QuarryHolder.Invoke(mGrpSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvEmployee), StringTable2.GetString(27584)))
+            Dim mCount As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummary)
         End If
     End Sub
 

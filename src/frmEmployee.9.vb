@@ -14,30 +14,30 @@ Partial Public Class frmEmployee
     ''' </summary>
     Private Sub ConfigureGridColumns2()
         Dim column As New GridColumn
-        Me.viewEmployee.Columns.Clear()
-        column = Me.viewEmployee.Columns.AddField(StringTable2.GetString(27322))
+        Me.grdEmployeeView.Columns.Clear()
+        column = Me.grdEmployeeView.Columns.AddField(StringTable2.GetString(27322))
         column.Caption = StringTable2.GetString(27322)
         column.UnboundType = CType(ResourceReader.ReadInt32(43116), UnboundColumnType)
-        Dim columnIndex As Integer = Me.viewEmployee.Columns.IndexOf(column)
+        Dim columnIndex As Integer = Me.grdEmployeeView.Columns.IndexOf(column)
         ' Any nonzero value makes the column visible, and only zero hides it.
         column.Visible = ResourceReader.ReadInt32(43120) <> 0
-        column = Me.viewEmployee.Columns.AddField(StringTable2.GetString(17092))
+        column = Me.grdEmployeeView.Columns.AddField(StringTable2.GetString(17092))
         column.Name = StringTable2.GetString(17092)
         column.Caption = StringTable2.GetString(27379)
         column.UnboundType = CType(ResourceReader.ReadInt32(43124), UnboundColumnType)
         column.Visible = ResourceReader.ReadInt32(43128) <> 0
-        column = Me.viewEmployee.Columns.AddField(StringTable2.GetString(17178))
+        column = Me.grdEmployeeView.Columns.AddField(StringTable2.GetString(17178))
         column.Caption = StringTable2.GetString(12823)
         column.UnboundType = CType(ResourceReader.ReadInt32(43132), UnboundColumnType)
         column.AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(43136), HorzAlignment)
         column.AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(43140), HorzAlignment)
         column.Visible = ResourceReader.ReadInt32(43144) <> 0
-        column = Me.viewEmployee.Columns.AddField(StringTable2.GetString(11681))
+        column = Me.grdEmployeeView.Columns.AddField(StringTable2.GetString(11681))
         column.Name = StringTable2.GetString(11681)
         column.Caption = StringTable2.GetString(77547)
         column.UnboundType = CType(ResourceReader.ReadInt32(43148), UnboundColumnType)
         column.Visible = ResourceReader.ReadInt32(43152) <> 0
-        column = Me.viewEmployee.Columns.AddField(StringTable2.GetString(27584))
+        column = Me.grdEmployeeView.Columns.AddField(StringTable2.GetString(27584))
         With column
             .Caption = StringTable2.GetString(13209)
             .UnboundType = CType(ResourceReader.ReadInt32(43156), UnboundColumnType)
@@ -49,7 +49,7 @@ Partial Public Class frmEmployee
         End With
 
         ' The cast throws if the control's main view is not a GridView.
-        With CType(Me.gridEmployee.MainView, GridView)
+        With CType(Me.grdEmployee.MainView, GridView)
             ' DefaultFont is shared, so this changes the default font of every DevExpress
             ' control in the application, not only this grid.
             AppearanceObject.DefaultFont = New Font(StringTable2.GetString(538), ResourceReader.ReadSingle(43176))
@@ -59,7 +59,7 @@ Partial Public Class frmEmployee
             .OptionsSelection.EnableAppearanceFocusedCell = ResourceReader.ReadInt32(43192) <> 0
         End With
 
-        With Me.viewEmployee
+        With Me.grdEmployeeView
             .RowHeight = ResourceReader.ReadInt32(43196)
             .ColumnPanelRowHeight = ResourceReader.ReadInt32(43200)
             ' The style value is a FontStyle flag set, so it can combine bold, italic and so
@@ -87,28 +87,28 @@ Partial Public Class frmEmployee
     ''GROUP ALL DATA
     Public Sub GroupAllData()
         ' Refreshes the rows from the data source before the summaries are rebuilt.
-        viewEmployee.RefreshData()
+        grdEmployeeView.RefreshData()
         ' Clearing first keeps repeated calls from adding duplicate group summaries.
-        viewEmployee.GroupSummary.Clear()
+        grdEmployeeView.GroupSummary.Clear()
         ' These two settings override the group panel and footer values read in
         ' ConfigureGridColumns2.
-        viewEmployee.OptionsView.ShowGroupPanel = True
-        viewEmployee.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
+        grdEmployeeView.OptionsView.ShowGroupPanel = True
+        grdEmployeeView.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
 
         Dim clmtotalYearly As New GridColumn
         ' This lookup uses the field added in ConfigureGridColumns2, so that method must have
         ' run first or the next lines fail.
-        clmtotalYearly = Me.viewEmployee.Columns(StringTable2.GetString(27584))
+        clmtotalYearly = Me.grdEmployeeView.Columns(StringTable2.GetString(27584))
         ' The column summary appears in the view footer, and the GroupSummary item added next
         ' gives a separate total for each group.
         clmtotalYearly.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(43280), SummaryItemType)
         clmtotalYearly.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
-        Dim groupTotal As GridGroupSummaryItem = Me.viewEmployee.GroupSummary.Add(CType(ResourceReader.ReadInt32(43284), SummaryItemType), StringTable2.GetString(27584))
+        Dim groupTotal As GridGroupSummaryItem = Me.grdEmployeeView.GroupSummary.Add(CType(ResourceReader.ReadInt32(43284), SummaryItemType), StringTable2.GetString(27584))
 
         Dim clmNbDeclaracion As New GridColumn
-        clmNbDeclaracion = Me.viewEmployee.Columns(StringTable2.GetString(17092))
+        clmNbDeclaracion = Me.grdEmployeeView.Columns(StringTable2.GetString(17092))
         clmNbDeclaracion.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(43288), SummaryItemType)
         clmNbDeclaracion.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        Dim group As GridGroupSummaryItem = Me.viewEmployee.GroupSummary.Add(CType(ResourceReader.ReadInt32(43292), SummaryItemType), StringTable2.GetString(17092))
+        Dim group As GridGroupSummaryItem = Me.grdEmployeeView.GroupSummary.Add(CType(ResourceReader.ReadInt32(43292), SummaryItemType), StringTable2.GetString(17092))
     End Sub
 End Class

@@ -48,7 +48,7 @@ Partial Class frmEmployee
             Me.ResetControlStates(sender, e)
         ElseIf CInt(keyCode) = Support.ResourceReader.ReadInt32(41576) Then
             If PrintButton.Enabled Then
-                Me.PrintGrid(sender, e)
+                Me.SaveEmployee2(sender, e)
             End If
         ElseIf CInt(keyCode) = Support.ResourceReader.ReadInt32(41580) Then
             ' Export also needs the button to be visible. And does not short-circuit, so both

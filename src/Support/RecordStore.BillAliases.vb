@@ -20,6 +20,15 @@ Namespace Global.Support
                     Return CompanyId
                 End Get
             End Property
+
+            ''' <summary>
+            ''' The company whose numbering row the employee window reads (CompanyId).
+            ''' </summary>
+            Public ReadOnly Property ActiveId As Integer
+                Get
+                    Return CompanyId
+                End Get
+            End Property
         End Structure
 
         Partial Public Structure ProductRecord
