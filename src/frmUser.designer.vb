@@ -352,7 +352,8 @@ Partial Class frmUser
         Me.ToolStrip.Expanded = True
         Me.ToolStrip.Font = New System.Drawing.Font("Segoe UI Semilight", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ToolStrip.ForeColor = System.Drawing.Color.Black
-        Me.ToolStrip.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnNew, Me.btnSave, Me.itemAbort, Me.btnEnable, Me.btnDisable, Me.btnRemove, Me.btnEdit, Me.btnPrint, Me.btnAddUser, Me.btnSettings, Me.btnExit})
+        Me.ToolStrip.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnNew, Me.btnSave, Me.btnEnable, Me.btnDisable, Me.btnRemove, Me.btnEdit, Me.btnPrint, Me.btnAddUser, Me.btnSettings, Me.btnExit})
+        Me.ToolStrip.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemAbort})
         Me.ToolStrip.LicenseKey = "YOUR-DOTNETBAR-LICENSE-KEY"
         Me.ToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip.Name = "ToolStrip"
