@@ -6,6 +6,7 @@ Partial Class frmBarcodeMain
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentLayout()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBarcodeMain))
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
@@ -127,6 +128,7 @@ Partial Class frmBarcodeMain
         '
         Me.btnBack2Item.BeginGroup = True
         Me.btnBack2Item.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnBack2Item.Image = CType(resources.GetObject("btnBack2Item.Icon"), System.Drawing.Image)
         Me.btnBack2Item.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnBack2Item.Name = "btnBack2Item"
         Me.btnBack2Item.Text = "Cancel"
@@ -135,6 +137,7 @@ Partial Class frmBarcodeMain
         '
         Me.btnFirstItem.BeginGroup = True
         Me.btnFirstItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnFirstItem.Image = CType(resources.GetObject("btnFirstItem.Icon"), System.Drawing.Image)
         Me.btnFirstItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFirstItem.Name = "btnFirstItem"
         Me.btnFirstItem.Text = "First"
@@ -142,6 +145,7 @@ Partial Class frmBarcodeMain
         'btnPreviousItem
         '
         Me.btnPreviousItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnPreviousItem.Image = CType(resources.GetObject("btnPreviousItem.Icon"), System.Drawing.Image)
         Me.btnPreviousItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPreviousItem.Name = "btnPreviousItem"
         Me.btnPreviousItem.Text = "Previous"
@@ -150,6 +154,7 @@ Partial Class frmBarcodeMain
         '
         Me.btnNextItem.BeginGroup = True
         Me.btnNextItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnNextItem.Image = CType(resources.GetObject("btnNextItem.Icon"), System.Drawing.Image)
         Me.btnNextItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNextItem.Name = "btnNextItem"
         Me.btnNextItem.Text = "Next"
@@ -158,6 +163,7 @@ Partial Class frmBarcodeMain
         '
         Me.btnLastItem.BeginGroup = True
         Me.btnLastItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnLastItem.Image = CType(resources.GetObject("btnLastItem.Icon"), System.Drawing.Image)
         Me.btnLastItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnLastItem.Name = "btnLastItem"
         Me.btnLastItem.Text = "Last"
@@ -166,6 +172,7 @@ Partial Class frmBarcodeMain
         '
         Me.btnAddNewItem.BeginGroup = True
         Me.btnAddNewItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnAddNewItem.Image = CType(resources.GetObject("btnAddNewItem.Icon"), System.Drawing.Image)
         Me.btnAddNewItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAddNewItem.Name = "btnAddNewItem"
         Me.btnAddNewItem.Text = "Add New"
@@ -173,6 +180,7 @@ Partial Class frmBarcodeMain
         'btnSaveItem
         '
         Me.btnSaveItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSaveItem.Image = CType(resources.GetObject("btnSaveItem.Icon"), System.Drawing.Image)
         Me.btnSaveItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSaveItem.Name = "btnSaveItem"
         Me.btnSaveItem.Text = "Save"
@@ -181,6 +189,7 @@ Partial Class frmBarcodeMain
         '
         Me.btnDeleteItem.BeginGroup = True
         Me.btnDeleteItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnDeleteItem.Image = CType(resources.GetObject("btnDeleteItem.Image"), System.Drawing.Image)
         Me.btnDeleteItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDeleteItem.Name = "btnDeleteItem"
         Me.btnDeleteItem.Text = "Close"
@@ -336,6 +345,7 @@ Partial Class frmBarcodeMain
         'btnSearch
         '
         Me.btnSearch.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSearch.Image = CType(resources.GetObject("btnSearch.Image"), System.Drawing.Image)
         Me.btnSearch.Location = New System.Drawing.Point(656, 16)
         Me.btnSearch.Name = "btnSearch"
         Me.btnSearch.Size = New System.Drawing.Size(86, 29)
@@ -549,6 +559,7 @@ Partial Class frmBarcodeMain
         Me.btnClose.FlatAppearance.BorderColor = System.Drawing.Color.White
         Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnClose.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.btnClose.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnClose.Location = New System.Drawing.Point(138, 9)
         Me.btnClose.Name = "btnClose"
@@ -565,6 +576,7 @@ Partial Class frmBarcodeMain
         Me.btnSave.FlatAppearance.BorderColor = System.Drawing.Color.White
         Me.btnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSave.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSave.Image = CType(resources.GetObject("btnSave.Image"), System.Drawing.Image)
         Me.btnSave.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnSave.Location = New System.Drawing.Point(57, 9)
         Me.btnSave.Name = "btnSave"
@@ -764,6 +776,7 @@ Partial Class frmBarcodeMain
         Me.Controls.Add(Me.STC1)
         Me.Controls.Add(Me.MetroToolbar1)
         Me.Font = New System.Drawing.Font("Arial", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "frmBarcodeMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

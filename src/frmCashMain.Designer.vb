@@ -106,6 +106,7 @@ Partial Class frmCashMain
         'btnCancel
         '
         Me.btnCancel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCancel.Image = CType(resources.GetObject("btnCancel.Image"), System.Drawing.Image)
         Me.btnCancel.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Text = "btnCancel"
@@ -114,6 +115,7 @@ Partial Class frmCashMain
         'btnSeparator2
         '
         Me.btnSeparator2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSeparator2.Image = CType(resources.GetObject("btnSeparator2.Image"), System.Drawing.Image)
         Me.btnSeparator2.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSeparator2.Name = "btnSeparator2"
         Me.btnSeparator2.Text = "btnSeparator2"
@@ -123,6 +125,7 @@ Partial Class frmCashMain
         '
         Me.btnSeparator.BeginGroup = True
         Me.btnSeparator.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSeparator.Image = CType(resources.GetObject("btnSeparator.Image"), System.Drawing.Image)
         Me.btnSeparator.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSeparator.Name = "btnSeparator"
         Me.btnSeparator.Text = "btnSeparator"
@@ -130,6 +133,7 @@ Partial Class frmCashMain
         'btnClose
         '
         Me.btnClose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
         Me.btnClose.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Text = "btnClose"
@@ -137,6 +141,7 @@ Partial Class frmCashMain
         'btnFirst
         '
         Me.btnFirst.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnFirst.Image = CType(resources.GetObject("btnFirst.Image"), System.Drawing.Image)
         Me.btnFirst.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFirst.Name = "btnFirst"
         Me.btnFirst.Text = "btnFirst"
@@ -145,6 +150,7 @@ Partial Class frmCashMain
         '
         Me.btnPrevious.BeginGroup = True
         Me.btnPrevious.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnPrevious.Image = CType(resources.GetObject("btnPrevious.Image"), System.Drawing.Image)
         Me.btnPrevious.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrevious.Name = "btnPrevious"
         Me.btnPrevious.Text = "btnPrevious"
@@ -153,6 +159,7 @@ Partial Class frmCashMain
         '
         Me.btnNext.BeginGroup = True
         Me.btnNext.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnNext.Image = CType(resources.GetObject("btnNext.Image"), System.Drawing.Image)
         Me.btnNext.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNext.Name = "btnNext"
         Me.btnNext.Text = "btnNext"
@@ -164,6 +171,7 @@ Partial Class frmCashMain
         Me.btnRibbonTabGroupSortFilter.BeginGroup = True
         Me.btnRibbonTabGroupSortFilter.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnRibbonTabGroupSortFilter.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnRibbonTabGroupSortFilter.Image = CType(resources.GetObject("btnRibbonTabGroupSortFilter.Image"), System.Drawing.Image)
         Me.btnRibbonTabGroupSortFilter.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnRibbonTabGroupSortFilter.Name = "btnRibbonTabGroupSortFilter"
         Me.btnRibbonTabGroupSortFilter.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnSort, Me.btnShowGroupingSort, Me.btnShowTotalsInformationSort, Me.btnShowAdvancedSearchPanelFlyout})
@@ -172,21 +180,25 @@ Partial Class frmCashMain
         '
         'btnSort
         '
+        Me.btnSort.Image = CType(resources.GetObject("btnSort.Image"), System.Drawing.Image)
         Me.btnSort.Name = "btnSort"
         Me.btnSort.Text = "Sort By"
         '
         'btnShowGroupingSort
         '
+        Me.btnShowGroupingSort.Image = CType(resources.GetObject("btnShowGroupingSort.Image"), System.Drawing.Image)
         Me.btnShowGroupingSort.Name = "btnShowGroupingSort"
         Me.btnShowGroupingSort.Text = "Nhóm"
         '
         'btnShowTotalsInformationSort
         '
+        Me.btnShowTotalsInformationSort.Image = CType(resources.GetObject("btnShowTotalsInformationSort.Image"), System.Drawing.Image)
         Me.btnShowTotalsInformationSort.Name = "btnShowTotalsInformationSort"
         Me.btnShowTotalsInformationSort.Text = "Tổng"
         '
         'btnShowAdvancedSearchPanelFlyout
         '
+        Me.btnShowAdvancedSearchPanelFlyout.Image = CType(resources.GetObject("btnShowAdvancedSearchPanelFlyout.Image"), System.Drawing.Image)
         Me.btnShowAdvancedSearchPanelFlyout.Name = "btnShowAdvancedSearchPanelFlyout"
         Me.btnShowAdvancedSearchPanelFlyout.Text = "Tìm kiếm nâng cao"
         '
@@ -194,6 +206,7 @@ Partial Class frmCashMain
         '
         Me.btnPrint.BeginGroup = True
         Me.btnPrint.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.SubItemsExpandWidth = 14
@@ -204,6 +217,7 @@ Partial Class frmCashMain
         '
         Me.btnDocuments.BeginGroup = True
         Me.btnDocuments.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnDocuments.Image = CType(resources.GetObject("btnDocuments.Image"), System.Drawing.Image)
         Me.btnDocuments.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDocuments.Name = "btnDocuments"
         Me.btnDocuments.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.Both
@@ -214,6 +228,7 @@ Partial Class frmCashMain
         'btnDocumentPrint
         '
         Me.btnDocumentPrint.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnDocumentPrint.Image = CType(resources.GetObject("btnDocumentPrint.Image"), System.Drawing.Image)
         Me.btnDocumentPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnDocumentPrint.Name = "btnDocumentPrint"
         Me.btnDocumentPrint.Text = "btnPrint"
@@ -221,6 +236,7 @@ Partial Class frmCashMain
         'btnPrintPreview
         '
         Me.btnPrintPreview.Enabled = False
+        Me.btnPrintPreview.Image = CType(resources.GetObject("btnPrintPreview.Image"), System.Drawing.Image)
         Me.btnPrintPreview.Name = "btnPrintPreview"
         Me.btnPrintPreview.Text = "btnPrintPreview"
         '
@@ -228,6 +244,7 @@ Partial Class frmCashMain
         '
         Me.btnOptions.BeginGroup = True
         Me.btnOptions.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnOptions.Image = CType(resources.GetObject("btnOptions.Image"), System.Drawing.Image)
         Me.btnOptions.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnOptions.Name = "btnOptions"
         Me.btnOptions.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnOption1, Me.btnOption2})
@@ -238,12 +255,14 @@ Partial Class frmCashMain
         'btnOption1
         '
         Me.btnOption1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnOption1.Image = CType(resources.GetObject("btnOption1.Image"), System.Drawing.Image)
         Me.btnOption1.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnOption1.Name = "btnOption1"
         Me.btnOption1.Text = "btnOption1"
         '
         'btnOption2
         '
+        Me.btnOption2.Image = CType(resources.GetObject("btnOption2.Image"), System.Drawing.Image)
         Me.btnOption2.Name = "btnOption2"
         Me.btnOption2.Text = "btnOption2"
         '
@@ -251,6 +270,7 @@ Partial Class frmCashMain
         '
         Me.btnLast.BeginGroup = True
         Me.btnLast.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnLast.Image = CType(resources.GetObject("btnLast.Image"), System.Drawing.Image)
         Me.btnLast.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnLast.Name = "btnLast"
         Me.btnLast.Text = "btnLast"
@@ -310,6 +330,7 @@ Partial Class frmCashMain
         Me.btnSelectDate.FlatAppearance.BorderColor = System.Drawing.Color.Silver
         Me.btnSelectDate.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSelectDate.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSelectDate.Image = CType(resources.GetObject("btnSelectDate.Image"), System.Drawing.Image)
         Me.btnSelectDate.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnSelectDate.Location = New System.Drawing.Point(311, 53)
         Me.btnSelectDate.Name = "btnSelectDate"
@@ -406,6 +427,7 @@ Partial Class frmCashMain
         'btnSelectStore
         '
         Me.btnSelectStore.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSelectStore.Image = CType(resources.GetObject("btnSelectStore.Image"), System.Drawing.Image)
         Me.btnSelectStore.Location = New System.Drawing.Point(581, 146)
         Me.btnSelectStore.Name = "btnSelectStore"
         Me.btnSelectStore.Size = New System.Drawing.Size(36, 33)
@@ -599,6 +621,7 @@ Partial Class frmCashMain
         Me.Controls.Add(Me.GB_Main)
         Me.Controls.Add(Me.Mtb_Main)
         Me.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.Name = "frmCashMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

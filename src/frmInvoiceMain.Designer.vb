@@ -139,6 +139,7 @@ Partial Class frmInvoiceMain
         'btnAdd
         '
         Me.btnAdd.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnAdd.Image = CType(resources.GetObject("btnAdd.Image"), System.Drawing.Image)
         Me.btnAdd.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.Text = "     Add" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "(F2)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
@@ -147,6 +148,7 @@ Partial Class frmInvoiceMain
         'btnEdit
         '
         Me.btnEdit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnEdit.Image = CType(resources.GetObject("btnEdit.Image"), System.Drawing.Image)
         Me.btnEdit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.Text = " Edit" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "(F2)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
@@ -156,6 +158,7 @@ Partial Class frmInvoiceMain
         '
         Me.btnRemove.BeginGroup = True
         Me.btnRemove.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnRemove.Image = CType(resources.GetObject("btnRemove.Image"), System.Drawing.Image)
         Me.btnRemove.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnRemove.Name = "btnRemove"
         Me.btnRemove.Text = "  Delete"
@@ -163,6 +166,7 @@ Partial Class frmInvoiceMain
         'btnClearForm
         '
         Me.btnClearForm.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnClearForm.Image = CType(resources.GetObject("btnClearForm.Image"), System.Drawing.Image)
         Me.btnClearForm.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnClearForm.Name = "btnClearForm"
         Me.btnClearForm.Text = "  New"
@@ -170,6 +174,7 @@ Partial Class frmInvoiceMain
         'btnRefresh
         '
         Me.btnRefresh.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnRefresh.Image = CType(resources.GetObject("btnRefresh.Image"), System.Drawing.Image)
         Me.btnRefresh.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnRefresh.Name = "btnRefresh"
         Me.btnRefresh.Text = "  Refresh"
@@ -178,6 +183,7 @@ Partial Class frmInvoiceMain
         '
         Me.btnPrint.BeginGroup = True
         Me.btnPrint.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnPrint.Image = CType(resources.GetObject("btnPrint.Image"), System.Drawing.Image)
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.Text = "   Print"
@@ -186,6 +192,7 @@ Partial Class frmInvoiceMain
         '
         Me.btnPreviousInv.BeginGroup = True
         Me.btnPreviousInv.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnPreviousInv.Image = CType(resources.GetObject("btnPreviousInv.Image"), System.Drawing.Image)
         Me.btnPreviousInv.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPreviousInv.Name = "btnPreviousInv"
         Me.btnPreviousInv.SubItemsExpandWidth = 12
@@ -195,6 +202,7 @@ Partial Class frmInvoiceMain
         '
         Me.btnNextInv.BeginGroup = True
         Me.btnNextInv.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnNextInv.Image = CType(resources.GetObject("btnNextInv.Image"), System.Drawing.Image)
         Me.btnNextInv.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnNextInv.Name = "btnNextInv"
         Me.btnNextInv.SubItemsExpandWidth = 12
@@ -204,6 +212,7 @@ Partial Class frmInvoiceMain
         '
         Me.btnSearch.BeginGroup = True
         Me.btnSearch.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSearch.Image = CType(resources.GetObject("btnSearch.Image"), System.Drawing.Image)
         Me.btnSearch.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSearch.Name = "btnSearch"
         Me.btnSearch.Text = "   Search"
@@ -215,6 +224,7 @@ Partial Class frmInvoiceMain
         Me.btnSend.BeginGroup = True
         Me.btnSend.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.btnSend.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSend.Image = CType(resources.GetObject("btnSend.Image"), System.Drawing.Image)
         Me.btnSend.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSend.Name = "btnSend"
         Me.btnSend.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnSendMail, Me.btnSendSMS, Me.btnSendWhatsApp, Me.btnPrintReceipt, Me.btnReturn})
@@ -223,26 +233,31 @@ Partial Class frmInvoiceMain
         '
         'btnSendMail
         '
+        Me.btnSendMail.Image = CType(resources.GetObject("btnSendMail.Image"), System.Drawing.Image)
         Me.btnSendMail.Name = "btnSendMail"
         Me.btnSendMail.Text = " EMail"
         '
         'btnSendSMS
         '
+        Me.btnSendSMS.Image = CType(resources.GetObject("btnSendSMS.Image"), System.Drawing.Image)
         Me.btnSendSMS.Name = "btnSendSMS"
         Me.btnSendSMS.Text = "  SMS"
         '
         'btnSendWhatsApp
         '
+        Me.btnSendWhatsApp.Image = CType(resources.GetObject("btnSendWhatsApp.Image"), System.Drawing.Image)
         Me.btnSendWhatsApp.Name = "btnSendWhatsApp"
         Me.btnSendWhatsApp.Text = "   WhatsApp"
         '
         'btnPrintReceipt
         '
+        Me.btnPrintReceipt.Image = CType(resources.GetObject("btnPrintReceipt.Image"), System.Drawing.Image)
         Me.btnPrintReceipt.Name = "btnPrintReceipt"
         Me.btnPrintReceipt.Text = "  Print Receipt"
         '
         'btnReturn
         '
+        Me.btnReturn.Image = CType(resources.GetObject("btnReturn.Image"), System.Drawing.Image)
         Me.btnReturn.Name = "btnReturn"
         Me.btnReturn.Text = "Sales" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Return"
         '
@@ -250,6 +265,7 @@ Partial Class frmInvoiceMain
         '
         Me.btnCloud.BeginGroup = True
         Me.btnCloud.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCloud.Image = CType(resources.GetObject("btnCloud.Image"), System.Drawing.Image)
         Me.btnCloud.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnCloud.Name = "btnCloud"
         Me.btnCloud.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.Both
@@ -260,6 +276,7 @@ Partial Class frmInvoiceMain
         'btnFullCloudBackUp
         '
         Me.btnFullCloudBackUp.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnFullCloudBackUp.Image = CType(resources.GetObject("btnFullCloudBackUp.Image"), System.Drawing.Image)
         Me.btnFullCloudBackUp.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnFullCloudBackUp.Name = "btnFullCloudBackUp"
         Me.btnFullCloudBackUp.Text = "BackUp"
@@ -267,6 +284,7 @@ Partial Class frmInvoiceMain
         'btnFullCloudRestore
         '
         Me.btnFullCloudRestore.Enabled = False
+        Me.btnFullCloudRestore.Image = CType(resources.GetObject("btnFullCloudRestore.Image"), System.Drawing.Image)
         Me.btnFullCloudRestore.Name = "btnFullCloudRestore"
         Me.btnFullCloudRestore.Text = "Restore"
         '
@@ -274,6 +292,7 @@ Partial Class frmInvoiceMain
         '
         Me.btnShowDesign.BeginGroup = True
         Me.btnShowDesign.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnShowDesign.Image = CType(resources.GetObject("btnShowDesign.Image"), System.Drawing.Image)
         Me.btnShowDesign.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnShowDesign.Name = "btnShowDesign"
         Me.btnShowDesign.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnAccessCtrl, Me.saveRMenu})
@@ -284,12 +303,14 @@ Partial Class frmInvoiceMain
         'btnAccessCtrl
         '
         Me.btnAccessCtrl.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnAccessCtrl.Image = CType(resources.GetObject("btnAccessCtrl.Image"), System.Drawing.Image)
         Me.btnAccessCtrl.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnAccessCtrl.Name = "btnAccessCtrl"
         Me.btnAccessCtrl.Text = "   Access"
         '
         'saveRMenu
         '
+        Me.saveRMenu.Image = CType(resources.GetObject("saveRMenu.Image"), System.Drawing.Image)
         Me.saveRMenu.Name = "saveRMenu"
         Me.saveRMenu.Text = "Save Font"
         '
@@ -297,6 +318,7 @@ Partial Class frmInvoiceMain
         '
         Me.btnExit.BeginGroup = True
         Me.btnExit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnExit.Image = CType(resources.GetObject("btnExit.Image"), System.Drawing.Image)
         Me.btnExit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnExit.Name = "btnExit"
         Me.btnExit.Text = "   Exit"
@@ -350,6 +372,7 @@ Partial Class frmInvoiceMain
         Me.btnFilter.FlatAppearance.BorderColor = System.Drawing.Color.White
         Me.btnFilter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnFilter.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.btnFilter.Image = CType(resources.GetObject("btnFilter.Image"), System.Drawing.Image)
         Me.btnFilter.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnFilter.Location = New System.Drawing.Point(232, 22)
         Me.btnFilter.Name = "btnFilter"
@@ -455,6 +478,7 @@ Partial Class frmInvoiceMain
         'btnSearchNumber
         '
         Me.btnSearchNumber.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSearchNumber.Image = CType(resources.GetObject("btnSearchNumber.Image"), System.Drawing.Image)
         Me.btnSearchNumber.Location = New System.Drawing.Point(590, 36)
         Me.btnSearchNumber.Name = "btnSearchNumber"
         Me.btnSearchNumber.Size = New System.Drawing.Size(18, 18)
@@ -543,6 +567,7 @@ Partial Class frmInvoiceMain
         Me.Controls.Add(Me.pnlMain)
         Me.Controls.Add(Me.tlbMain)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
         Me.Name = "frmInvoiceMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -30,6 +30,7 @@ Partial Class frmPrintSlip
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPrintSlip))
         Me.Viewer = New DataDynamics.ActiveReports.Viewer.Viewer()
         Me.SuspendLayout()
         '
@@ -61,6 +62,7 @@ Partial Class frmPrintSlip
         Me.ClientSize = New System.Drawing.Size(792, 574)
         Me.Controls.Add(Me.Viewer)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False

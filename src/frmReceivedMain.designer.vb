@@ -100,6 +100,7 @@ Partial Class frmReceivedMain
         'LoadItem
         '
         Me.LoadItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LoadItem.Image = CType(resources.GetObject("LoadItem.Image"), System.Drawing.Image)
         Me.LoadItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.LoadItem.Name = "LoadItem"
         Me.LoadItem.Text = "Nuevo"
@@ -108,6 +109,7 @@ Partial Class frmReceivedMain
         'SaveItem
         '
         Me.SaveItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SaveItem.Image = CType(resources.GetObject("SaveItem.Image"), System.Drawing.Image)
         Me.SaveItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.SaveItem.Name = "SaveItem"
         Me.SaveItem.Text = "Guardar"
@@ -117,6 +119,7 @@ Partial Class frmReceivedMain
         '
         Me.PrintItem.BeginGroup = True
         Me.PrintItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PrintItem.Image = CType(resources.GetObject("PrintItem.Image"), System.Drawing.Image)
         Me.PrintItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.PrintItem.Name = "PrintItem"
         Me.PrintItem.Text = "Imprimir"
@@ -124,6 +127,7 @@ Partial Class frmReceivedMain
         'DeleteItem
         '
         Me.DeleteItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.DeleteItem.Image = CType(resources.GetObject("DeleteItem.Image"), System.Drawing.Image)
         Me.DeleteItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.DeleteItem.Name = "DeleteItem"
         Me.DeleteItem.Text = "Eliminar"
@@ -131,6 +135,7 @@ Partial Class frmReceivedMain
         'EditItem
         '
         Me.EditItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.EditItem.Image = CType(resources.GetObject("EditItem.Image"), System.Drawing.Image)
         Me.EditItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.EditItem.Name = "EditItem"
         Me.EditItem.Text = "Editar"
@@ -139,6 +144,7 @@ Partial Class frmReceivedMain
         '
         Me.InsertItem.BeginGroup = True
         Me.InsertItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.InsertItem.Image = CType(resources.GetObject("InsertItem.Image"), System.Drawing.Image)
         Me.InsertItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.InsertItem.Name = "InsertItem"
         Me.InsertItem.Text = "Insertar"
@@ -147,6 +153,7 @@ Partial Class frmReceivedMain
         '
         Me.RefreshItem.BeginGroup = True
         Me.RefreshItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.RefreshItem.Image = CType(resources.GetObject("RefreshItem.Image"), System.Drawing.Image)
         Me.RefreshItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.RefreshItem.Name = "RefreshItem"
         Me.RefreshItem.SubItemsExpandWidth = 14
@@ -157,6 +164,7 @@ Partial Class frmReceivedMain
         '
         Me.ExportExcelItem.BeginGroup = True
         Me.ExportExcelItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ExportExcelItem.Image = CType(resources.GetObject("ExportExcelItem.Image"), System.Drawing.Image)
         Me.ExportExcelItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ExportExcelItem.Name = "ExportExcelItem"
         Me.ExportExcelItem.SubItemsExpandWidth = 14
@@ -167,6 +175,7 @@ Partial Class frmReceivedMain
         '
         Me.ZoomInItem.BeginGroup = True
         Me.ZoomInItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ZoomInItem.Image = CType(resources.GetObject("ZoomInItem.Image"), System.Drawing.Image)
         Me.ZoomInItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ZoomInItem.Name = "ZoomInItem"
         Me.ZoomInItem.Text = "Zoom +"
@@ -178,6 +187,7 @@ Partial Class frmReceivedMain
         Me.ZoomOutItem.BeginGroup = True
         Me.ZoomOutItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.ZoomOutItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ZoomOutItem.Image = CType(resources.GetObject("ZoomOutItem.Image"), System.Drawing.Image)
         Me.ZoomOutItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ZoomOutItem.Name = "ZoomOutItem"
         Me.ZoomOutItem.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ZoomItem, Me.NavFirstItem, Me.NavPreviousItem, Me.NavNextItem, Me.NavLastItem})
@@ -186,26 +196,31 @@ Partial Class frmReceivedMain
         '
         'ZoomItem
         '
+        Me.ZoomItem.Image = CType(resources.GetObject("ZoomItem.Image"), System.Drawing.Image)
         Me.ZoomItem.Name = "ZoomItem"
         Me.ZoomItem.Text = "Zoom"
         '
         'NavFirstItem
         '
+        Me.NavFirstItem.Image = CType(resources.GetObject("NavFirstItem.Image"), System.Drawing.Image)
         Me.NavFirstItem.Name = "NavFirstItem"
         Me.NavFirstItem.Text = "Primero"
         '
         'NavPreviousItem
         '
+        Me.NavPreviousItem.Image = CType(resources.GetObject("NavPreviousItem.Image"), System.Drawing.Image)
         Me.NavPreviousItem.Name = "NavPreviousItem"
         Me.NavPreviousItem.Text = "Anterior"
         '
         'NavNextItem
         '
+        Me.NavNextItem.Image = CType(resources.GetObject("NavNextItem.Image"), System.Drawing.Image)
         Me.NavNextItem.Name = "NavNextItem"
         Me.NavNextItem.Text = "Siguiente"
         '
         'NavLastItem
         '
+        Me.NavLastItem.Image = CType(resources.GetObject("NavLastItem.Image"), System.Drawing.Image)
         Me.NavLastItem.Name = "NavLastItem"
         Me.NavLastItem.Text = "Último"
         '
@@ -213,6 +228,7 @@ Partial Class frmReceivedMain
         '
         Me.ApplyFilterItem.BeginGroup = True
         Me.ApplyFilterItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ApplyFilterItem.Image = CType(resources.GetObject("ApplyFilterItem.Image"), System.Drawing.Image)
         Me.ApplyFilterItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ApplyFilterItem.Name = "ApplyFilterItem"
         Me.ApplyFilterItem.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.Both
@@ -223,6 +239,7 @@ Partial Class frmReceivedMain
         'DeleteFilterItem
         '
         Me.DeleteFilterItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.DeleteFilterItem.Image = CType(resources.GetObject("DeleteFilterItem.Image"), System.Drawing.Image)
         Me.DeleteFilterItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.DeleteFilterItem.Name = "DeleteFilterItem"
         Me.DeleteFilterItem.Text = "Quitar filtro"
@@ -230,6 +247,7 @@ Partial Class frmReceivedMain
         'SearchItem
         '
         Me.SearchItem.Checked = True
+        Me.SearchItem.Image = CType(resources.GetObject("SearchItem.Image"), System.Drawing.Image)
         Me.SearchItem.Name = "SearchItem"
         Me.SearchItem.Text = "Buscar"
         '
@@ -237,6 +255,7 @@ Partial Class frmReceivedMain
         '
         Me.SearchFirstItem.BeginGroup = True
         Me.SearchFirstItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SearchFirstItem.Image = CType(resources.GetObject("SearchFirstItem.Image"), System.Drawing.Image)
         Me.SearchFirstItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.SearchFirstItem.Name = "SearchFirstItem"
         Me.SearchFirstItem.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.SearchPreviousItem, Me.SearchNextItem})
@@ -247,12 +266,14 @@ Partial Class frmReceivedMain
         'SearchPreviousItem
         '
         Me.SearchPreviousItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SearchPreviousItem.Image = CType(resources.GetObject("SearchPreviousItem.Image"), System.Drawing.Image)
         Me.SearchPreviousItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.SearchPreviousItem.Name = "SearchPreviousItem"
         Me.SearchPreviousItem.Text = "Anterior"
         '
         'SearchNextItem
         '
+        Me.SearchNextItem.Image = CType(resources.GetObject("SearchNextItem.Image"), System.Drawing.Image)
         Me.SearchNextItem.Name = "SearchNextItem"
         Me.SearchNextItem.Text = "Siguiente"
         '
@@ -260,6 +281,7 @@ Partial Class frmReceivedMain
         '
         Me.ViewPrintItem.BeginGroup = True
         Me.ViewPrintItem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ViewPrintItem.Image = CType(resources.GetObject("ViewPrintItem.Image"), System.Drawing.Image)
         Me.ViewPrintItem.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.ViewPrintItem.Name = "ViewPrintItem"
         Me.ViewPrintItem.Text = "Imprimir"
@@ -307,6 +329,7 @@ Partial Class frmReceivedMain
         Me.FilterDateBtn.FlatAppearance.BorderColor = System.Drawing.Color.DarkOrange
         Me.FilterDateBtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.FilterDateBtn.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilterDateBtn.Image = CType(resources.GetObject("FilterDateBtn.Image"), System.Drawing.Image)
         Me.FilterDateBtn.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.FilterDateBtn.Location = New System.Drawing.Point(820, 29)
         Me.FilterDateBtn.Name = "FilterDateBtn"
@@ -411,6 +434,7 @@ Partial Class frmReceivedMain
         'ApplyFilterBtn
         '
         Me.ApplyFilterBtn.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ApplyFilterBtn.Image = CType(resources.GetObject("ApplyFilterBtn.Image"), System.Drawing.Image)
         Me.ApplyFilterBtn.Location = New System.Drawing.Point(820, 40)
         Me.ApplyFilterBtn.Name = "ApplyFilterBtn"
         Me.ApplyFilterBtn.Size = New System.Drawing.Size(116, 58)
@@ -503,6 +527,7 @@ Partial Class frmReceivedMain
         Me.Controls.Add(Me.FilterIncludeGroupBox)
         Me.Controls.Add(Me.Toolbar)
         Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
         Me.Name = "frmReceivedMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
