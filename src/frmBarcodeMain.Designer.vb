@@ -101,7 +101,8 @@ Partial Class frmBarcodeMain
         Me.MetroToolbar1.Expanded = True
         Me.MetroToolbar1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MetroToolbar1.ForeColor = System.Drawing.Color.Black
-        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnBack2Item, Me.btnFirstItem, Me.btnPreviousItem, Me.btnNextItem, Me.btnLastItem, Me.btnAddNewItem, Me.btnSaveItem, Me.btnDeleteItem, Me.ItemA4, Me.ItemA5Horse, Me.ItemA7Horse, Me.ItemA7Elephant, Me.ItemLoadData, Me.ItemLoadText, Me.ItemSaveText})
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnBack2Item, Me.btnFirstItem, Me.btnPreviousItem, Me.btnNextItem, Me.btnLastItem, Me.btnAddNewItem, Me.btnSaveItem, Me.btnDeleteItem})
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ItemA4, Me.ItemA5Horse, Me.ItemA7Horse, Me.ItemA7Elephant, Me.ItemLoadData, Me.ItemLoadText, Me.ItemSaveText})
         Me.MetroToolbar1.LicenseKey = "PLACEHOLDER-LICENSE-KEY"
         Me.MetroToolbar1.Location = New System.Drawing.Point(0, 30)
         Me.MetroToolbar1.Name = "MetroToolbar1"

@@ -123,7 +123,7 @@ Partial Public Class frmCustomer
 
         ' The grid's main view, treated as a GridView. The option settings below use it before
         ' they turn to CustomerView.
-        mainView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(dgvData))
+        mainView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(CustomerGrid))
         SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37420)))
         currentView = mainView
         DeliveryRoutes.Invoke(DepartmentHolder.Invoke(currentView), ResourceReader.ReadInt32(37424) <> 0)

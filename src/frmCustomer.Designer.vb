@@ -519,6 +519,10 @@ Partial Class frmCustomer
         Me.KeyPreview = True
         Me.Name = "frmCustomer"
         Me.Text = "frmCustomer"
+        '
+        'The grid code reads the customer grid under this name
+        '
+        Me.CustomerGrid = Me.dgvData
         Me.GridMenu.ResumeLayout(False)
         Me.EditPanel.ResumeLayout(False)
         Me.EditPanel.PerformLayout()

@@ -16,7 +16,7 @@ Partial Public Class frmInvoiceMain
         If DatabaseModule.IsUpdating Then
             ' DatabaseModule.LongValue is read here, before the assignment below overwrites it, so
             ' the table is built from the value left by the earlier change.
-            GridBinder.Attach(DataGridsm, BuildInvoiceTable2(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
+            GridBinder.Attach(InvoiceGrid, BuildInvoiceTable2(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
             Call InitializeInvoiceGrid()
             SlotHolder023.Attach(Me)
         End If

@@ -572,6 +572,10 @@ Partial Class frmInvoiceMain
         Me.Name = "frmInvoiceMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "BillXPress"
+        '
+        'The load code binds the list's grid under this name
+        '
+        Me.InvoiceGrid = Me.DataGridsm
         Me.tlbMain.ResumeLayout(False)
         Me.pnlMain.ResumeLayout(False)
         Me.pnlMain.PerformLayout()
