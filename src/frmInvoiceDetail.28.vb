@@ -151,12 +151,12 @@ Partial Public Class frmInvoiceDetail
     End Function
 
     ''' <summary>
-    ''' Writes a line's tax into its Tax Amt cell: the A bill value at its rate, the PR bill value
-    ''' at its rate, and the additional tax.
+    ''' Writes a line's tax into its tax amount cell (col_TaxAmt): the A bill value at its rate,
+    ''' the PR bill value at its rate, and the additional tax.
     ''' </summary>
     Private Sub CalcTax(ByVal rowIndex As Integer, ByVal aBillValue As Double, ByVal aBillRate As Double, ByVal additionalTax As Object, ByVal prBillValue As Double, ByVal prBillRate As Double)
         Dim tax As Double = aBillValue * aBillRate / 100 + prBillValue * prBillRate / 100 + Val(ConvertNulltoEmptyString(additionalTax))
-        _dataGridView.Item("TaxAmt", rowIndex).Value = Math.Round(tax, 2)
+        _dataGridView.Item("col_TaxAmt", rowIndex).Value = Math.Round(tax, 2)
     End Sub
 
     ''' <summary>

@@ -247,6 +247,14 @@ Partial Class frmInvoiceDetail
     Friend WithEvents col_GrossValue As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_TariffValuePercent As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents col_TariffValue As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_BillAmount As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_PrevAB As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_PrevRB As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_RemainingQty As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_TaxPercent As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_TaxableAmt As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_AdditionalTax As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_TaxAmt As System.Windows.Forms.DataGridViewTextBoxColumn
 
     ''' <summary>Whether a receipt's lines run out of the page; the receipts read it.</summary>
     Friend blnOutofPage As Boolean
@@ -634,6 +642,14 @@ Partial Class frmInvoiceDetail
         Me.col_GrossValue = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.col_TariffValuePercent = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.col_TariffValue = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_BillAmount = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_PrevAB = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_PrevRB = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_RemainingQty = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_TaxPercent = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_TaxableAmt = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_AdditionalTax = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.col_TaxAmt = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.LayoutPanel = New System.Windows.Forms.TableLayoutPanel()
         CType(Me._invoiceTabs, System.ComponentModel.ISupportInitialize).BeginInit()
         Me._invoiceTabs.SuspendLayout()
@@ -719,7 +735,7 @@ Partial Class frmInvoiceDetail
         '
         '_dataGridView
         '
-        Me._dataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.col_Qty, Me.col_UnitPrice, Me.col_GrossValue, Me.col_TariffValuePercent, Me.col_TariffValue})
+        Me._dataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.col_Qty, Me.col_UnitPrice, Me.col_GrossValue, Me.col_TariffValuePercent, Me.col_TariffValue, Me.col_BillAmount, Me.col_PrevAB, Me.col_PrevRB, Me.col_RemainingQty, Me.col_TaxPercent, Me.col_TaxableAmt, Me.col_AdditionalTax, Me.col_TaxAmt})
         Me._dataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me._dataGridView.Name = "_dataGridView"
         Me._dataGridView.TabIndex = 1
@@ -748,6 +764,46 @@ Partial Class frmInvoiceDetail
         '
         Me.col_TariffValue.HeaderText = "col_TariffValue"
         Me.col_TariffValue.Name = "col_TariffValue"
+        '
+        'col_BillAmount
+        '
+        Me.col_BillAmount.HeaderText = "col_BillAmount"
+        Me.col_BillAmount.Name = "col_BillAmount"
+        '
+        'col_PrevAB
+        '
+        Me.col_PrevAB.HeaderText = "col_PrevAB"
+        Me.col_PrevAB.Name = "col_PrevAB"
+        '
+        'col_PrevRB
+        '
+        Me.col_PrevRB.HeaderText = "col_PrevRB"
+        Me.col_PrevRB.Name = "col_PrevRB"
+        '
+        'col_RemainingQty
+        '
+        Me.col_RemainingQty.HeaderText = "col_RemainingQty"
+        Me.col_RemainingQty.Name = "col_RemainingQty"
+        '
+        'col_TaxPercent
+        '
+        Me.col_TaxPercent.HeaderText = "col_TaxPercent"
+        Me.col_TaxPercent.Name = "col_TaxPercent"
+        '
+        'col_TaxableAmt
+        '
+        Me.col_TaxableAmt.HeaderText = "col_TaxableAmt"
+        Me.col_TaxableAmt.Name = "col_TaxableAmt"
+        '
+        'col_AdditionalTax
+        '
+        Me.col_AdditionalTax.HeaderText = "col_AdditionalTax"
+        Me.col_AdditionalTax.Name = "col_AdditionalTax"
+        '
+        'col_TaxAmt
+        '
+        Me.col_TaxAmt.HeaderText = "col_TaxAmt"
+        Me.col_TaxAmt.Name = "col_TaxAmt"
         '
         'LayoutPanel
         '
