@@ -1,0 +1,127 @@
+Imports System.Windows.Forms
+Imports Support
+
+''' <summary>
+''' The quotation list's new button in the main window of an unregistered copy (its quotation
+''' limit), the quotation window's keys and preview check, the keys of the quotation-to-invoice
+''' dialog and the cash-to-invoice dialog with nothing to convert.
+''' </summary>
+Public Class QuotationTests
+    Implements IDisposable
+
+    Private ReadOnly _session As New MainWindowSession()
+    Private ReadOnly _db As New clsDataBase()
+
+    Public Sub New()
+        ' An unregistered copy, as the program starts.
+        AppFlags.IsQuietMode = True
+        _db.DoSQL("CREATE TABLE QOTHD (ID INTEGER PRIMARY KEY, HNMBR TEXT)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _session.Dispose()
+    End Sub
+
+    Private Function OpenQuotationList(ByVal quotations As Integer) As frmQuotationMain
+        For i As Integer = 1 To quotations
+            _db.DoSQL("INSERT INTO QOTHD (HNMBR) VALUES ('Q" & i & "')")
+        Next
+        Dim list As frmQuotationMain = Global.BelriRia.My.MyProject.Forms.frmQuotationMain
+        list.MdiParent = _session.Main
+        list.Show()
+        Return list
+    End Function
+
+    Private Shared Function OpenQuotations() As frmQuotationDetail()
+        Return Application.OpenForms.OfType(Of frmQuotationDetail)().ToArray()
+    End Function
+
+    <Fact>
+    Public Sub NewQuotationOpensTheQuotationWindowInTheMainWindowOnce()
+        Dim list As frmQuotationMain = OpenQuotationList(10)
+        DatabaseModule.IsDataLoaded = True
+
+        MainWindowSession.Click(list.ButtonItem1)
+        Dim quotation As frmQuotationDetail = OpenQuotations().Single()
+        Assert.Same(_session.Main, quotation.MdiParent)
+        Assert.Equal(DockStyle.Fill, quotation.Dock)
+        Assert.False(DatabaseModule.IsDataLoaded)
+        Assert.True(AppFlags.IsNewRecord)
+
+        quotation.Visible = False
+        MainWindowSession.Click(list.ButtonItem1)
+        Assert.Same(quotation, OpenQuotations().Single())
+        Assert.True(quotation.Visible)
+        Assert.Empty(_session.Messages.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub AnUnregisteredCopyStopsAtTenQuotations()
+        Dim list As frmQuotationMain = OpenQuotationList(11)
+
+        MainWindowSession.Click(list.ButtonItem1)
+
+        Assert.Equal({"Quotation"}, _session.Messages.Shown)
+        Assert.Empty(OpenQuotations())
+    End Sub
+
+    Private Function OpenNewQuotation() As frmQuotationDetail
+        MainWindowSession.Click(OpenQuotationList(0).ButtonItem1)
+        Return OpenQuotations().Single()
+    End Function
+
+    <Fact>
+    Public Sub PreviewOfAQuotationWithoutItemsAsksForItemsFirst()
+        Dim quotation As frmQuotationDetail = OpenNewQuotation()
+        Dim shownTab As DevComponents.DotNetBar.SuperTabItem = quotation.tabQuotation.SelectedTab
+        _session.Messages.Shown.Clear()
+
+        quotation.btnPreview.PerformClick()
+
+        Assert.Single(_session.Messages.Shown)
+        Assert.Same(quotation.txtItemCode, quotation.ActiveControl)
+        Assert.Same(shownTab, quotation.tabQuotation.SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub QuotationWindowKeysPreviewAndClose()
+        Dim quotation As frmQuotationDetail = OpenNewQuotation()
+        _session.Messages.Shown.Clear()
+
+        MainWindowSession.KeyDown(quotation, Keys.F5)
+        Assert.Single(_session.Messages.Shown)
+
+        MainWindowSession.KeyDown(quotation, Keys.F8)
+        Assert.Empty(OpenQuotations())
+    End Sub
+
+    <Fact>
+    Public Sub QuotationToInvoiceDialogClosesOnEscapeOnly()
+        Dim dialog As New frmQuotationToInvoice()
+        dialog.Show()
+
+        For Each key As Keys In {Keys.F1, Keys.F2, Keys.F3, Keys.F4, Keys.F5, Keys.F6}
+            MainWindowSession.KeyDown(dialog, key)
+        Next
+        Assert.True(dialog.Visible)
+
+        MainWindowSession.KeyDown(dialog, Keys.Escape)
+        Assert.False(dialog.Visible)
+        Assert.Empty(_session.Messages.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub CashToInvoiceWithNoCashBillsAsksNothingAndExitCloses()
+        Dim dialog As New frmCashToInvoice()
+        dialog.Show()
+        _session.Messages.Shown.Clear()
+
+        ' With no cash bill listed, converting asks nothing and opens no invoice.
+        MainWindowSession.Click(dialog.btnSave)
+        Assert.Empty(_session.Messages.Shown)
+        Assert.Empty(Application.OpenForms.OfType(Of frmInvoiceDetail)())
+
+        MainWindowSession.Click(dialog.btnExit)
+        Assert.True(dialog.IsDisposed)
+    End Sub
+End Class
