@@ -1,0 +1,93 @@
+Imports System.Windows.Forms
+
+''' <summary>
+''' The print buttons in front of the receipt, bill and cover page reports: what each refuses to
+''' print. The reports themselves run only on print settings and hidden values that nothing here
+''' sets, so no test runs them.
+''' </summary>
+<Collection("DatabaseModule")>
+Public Class ReceiptReportTests
+    Implements IDisposable
+
+    ' The windows' Load handlers read hidden strings and raise errors; a message loop's handler
+    ' reports them and the window stays open.
+    Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+
+    Public Sub New()
+        AddHandler Application.ThreadException, _onError
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.ThreadException, _onError
+    End Sub
+
+    ' Clicks the button and closes each message box it shows, as the user's OK would; returns
+    ' their captions.
+    Private Shared Function Click(ByVal button As Button) As List(Of String)
+        Dim captions As New List(Of String)
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            captions.Add(box.Text)
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            button.PerformClick()
+        End Using
+        Return captions
+    End Function
+
+    <Theory>
+    <InlineData("", "Consignee", "12", "txtCustomerName1")>
+    <InlineData("Party", "", "12", "cmbPartyName2")>
+    <InlineData("Party", "Consignee", "", "cmbBillType")>
+    Public Sub AnIncompleteBillIsNotPrintedAndTheFocusGoesToWhatIsMissing(ByVal party As String, ByVal consignee As String, ByVal billNo As String, ByVal missing As String)
+        Using bill As New frmInvBillDetail()
+            bill.Show()
+            bill.txtCustomerName1.Text = party
+            bill.txtCustomerName2.Text = consignee
+            bill.txtBillNO1.Text = billNo
+
+            Assert.Equal({"Billing"}, Click(bill.SaveButton))
+            Assert.Equal(missing, bill.ActiveControl.Name)
+            Assert.NotSame(bill.tabPreview, bill.tabBill.SelectedTab)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ABillNumberAbove730000IsNotPrintedAndNothingIsSaid()
+        Using bill As New frmInvBillDetail()
+            bill.Show()
+            bill.txtCustomerName1.Text = "Party"
+            bill.txtCustomerName2.Text = "Consignee"
+            bill.txtBillNO1.Text = "730001"
+
+            Assert.Empty(Click(bill.SaveButton))
+            Assert.NotSame(bill.tabPreview, bill.tabBill.SelectedTab)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACoverPageWithoutACustomerIsNotBuiltAndTheCoverPageTabShows()
+        Using received As New frmReceivedDetail()
+            received.Show()
+            received.txtCoverCustomer.Text = ""
+
+            Assert.Equal({""}, Click(received.btnPreview))
+            Assert.Same(received.tabCoverPage, received.tabMain.SelectedTab)
+            Assert.Null(received.swCoverPage.Document)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnInvoiceWithoutAReceiptNumberPrintsNoReceiptAndSaysNothing()
+        Using invoice As New frmInvoiceDetail()
+            invoice.Show()
+
+            Assert.Empty(Click(invoice.PrintButton))
+            Assert.NotSame(invoice._printTabItem, invoice._invoiceTabs.SelectedTab)
+            Assert.Null(invoice._viewerOne.Document)
+        End Using
+    End Sub
+End Class
