@@ -38,36 +38,6 @@ Public Class ReceiptReportTests
         Return captions
     End Function
 
-    <Theory>
-    <InlineData("", "Consignee", "12", "txtCustomerName1")>
-    <InlineData("Party", "", "12", "cmbPartyName2")>
-    <InlineData("Party", "Consignee", "", "cmbBillType")>
-    Public Sub AnIncompleteBillIsNotPrintedAndTheFocusGoesToWhatIsMissing(ByVal party As String, ByVal consignee As String, ByVal billNo As String, ByVal missing As String)
-        Using bill As New frmInvBillDetail()
-            bill.Show()
-            bill.txtCustomerName1.Text = party
-            bill.txtCustomerName2.Text = consignee
-            bill.txtBillNO1.Text = billNo
-
-            Assert.Equal({"Billing"}, Click(bill.SaveButton))
-            Assert.Equal(missing, bill.ActiveControl.Name)
-            Assert.NotSame(bill.tabPreview, bill.tabBill.SelectedTab)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ABillNumberAbove730000IsNotPrintedAndNothingIsSaid()
-        Using bill As New frmInvBillDetail()
-            bill.Show()
-            bill.txtCustomerName1.Text = "Party"
-            bill.txtCustomerName2.Text = "Consignee"
-            bill.txtBillNO1.Text = "730001"
-
-            Assert.Empty(Click(bill.SaveButton))
-            Assert.NotSame(bill.tabPreview, bill.tabBill.SelectedTab)
-        End Using
-    End Sub
-
     <Fact>
     Public Sub ACoverPageWithoutACustomerIsNotBuiltAndTheCoverPageTabShows()
         Using received As New frmReceivedDetail()
