@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 ''' <summary>
-''' The print buttons in front of the receipt, bill and cover page reports: what each refuses to
+''' The print buttons in front of the receipt and cover page reports: what each refuses to
 ''' print. The reports themselves run only on print settings and hidden values that nothing here
 ''' sets, so no test runs them.
 ''' </summary>
