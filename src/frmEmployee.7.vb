@@ -69,7 +69,7 @@ Partial Public Class frmEmployee
         Support.Holder043.Invoke(txtEmployeeNumber)
     End Sub
 
-    Private Sub SetupForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub SetupForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Support.FormCloser.Invoke(Me)
     End Sub
 

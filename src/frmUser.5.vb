@@ -84,7 +84,7 @@ Partial Public Class frmUser
         End If
     End Sub
 
-    Private Sub OnFormShown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub OnFormShown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         FormCloser.Invoke(Me)
     End Sub
 
