@@ -1,6 +1,15 @@
 Partial Class frmEmployee
     Inherits DevExpress.XtraEditors.XtraForm
 
+    ''' <summary>
+    ''' Every control field stays Nothing until InitializeComponent assigns it, so nothing may use
+    ''' the controls before this call.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
