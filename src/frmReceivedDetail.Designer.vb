@@ -73,8 +73,11 @@ Partial Class frmReceivedDetail
     Friend WithEvents grvItemSecColPrice As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents grvItemSecColQty As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents grvItemSecColBatchnumber As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colProductCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colProductName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colQty As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colPricePerItem As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colAmount As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colDiscountPercent As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colDiscountAmount As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colPriceAftDiscount As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -191,8 +194,11 @@ Partial Class frmReceivedDetail
         Me.grvItemSecColPrice = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.grvItemSecColQty = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.grvItemSecColBatchnumber = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colProductCode = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colProductName = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colQty = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colPricePerItem = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colAmount = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colDiscountPercent = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colDiscountAmount = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colPriceAftDiscount = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -959,11 +965,23 @@ Partial Class frmReceivedDetail
         '
         'dgvData
         '
-        Me.dgvData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colQty, Me.colPricePerItem, Me.colDiscountPercent, Me.colDiscountAmount, Me.colPriceAftDiscount})
+        'The line edit handler reads quantity and price at 2 and 3, the discount amount at 5 and the
+        'discount percent at 6.
+        Me.dgvData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colProductCode, Me.colProductName, Me.colQty, Me.colPricePerItem, Me.colAmount, Me.colDiscountAmount, Me.colDiscountPercent, Me.colPriceAftDiscount})
         Me.dgvData.Location = New System.Drawing.Point(8, 532)
         Me.dgvData.Name = "dgvData"
         Me.dgvData.Size = New System.Drawing.Size(960, 220)
         Me.dgvData.TabIndex = 77
+        '
+        'colProductCode
+        '
+        Me.colProductCode.HeaderText = "colProductCode"
+        Me.colProductCode.Name = "colProductCode"
+        '
+        'colProductName
+        '
+        Me.colProductName.HeaderText = "colProductName"
+        Me.colProductName.Name = "colProductName"
         '
         'colQty
         '
@@ -974,6 +992,11 @@ Partial Class frmReceivedDetail
         '
         Me.colPricePerItem.HeaderText = "colPricePerItem"
         Me.colPricePerItem.Name = "colPricePerItem"
+        '
+        'colAmount
+        '
+        Me.colAmount.HeaderText = "colAmount"
+        Me.colAmount.Name = "colAmount"
         '
         'colDiscountPercent
         '
