@@ -90,7 +90,7 @@ Partial Public Class frmReceivedMain
     ''' </summary>
     Private Function CanAddNewRecord() As Boolean
         If Not Support.AppFlags.IsQuietMode Then Return True
-        Return _database.RecordCount("SELECT COUNT(*) FROM Received WHERE Locked = 1") = 0
+        Return _database.GetRecordCount("SELECT COUNT(*) FROM Received WHERE Locked = 1") = 0
     End Function
 
     ''' <summary>
