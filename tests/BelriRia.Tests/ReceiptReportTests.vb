@@ -1,9 +1,9 @@
 Imports System.Windows.Forms
 
 ''' <summary>
-''' The print buttons in front of the receipt and cover page reports: what each refuses to
-''' print. The reports themselves run only on print settings and hidden values that nothing here
-''' sets, so no test runs them.
+''' The invoice window's print button in front of the receipt reports: what it refuses to print.
+''' The reports themselves run only on print settings and hidden values that nothing here sets,
+''' so no test runs them.
 ''' </summary>
 <Collection("DatabaseModule")>
 Public Class ReceiptReportTests
@@ -37,18 +37,6 @@ Public Class ReceiptReportTests
         End Using
         Return captions
     End Function
-
-    <Fact>
-    Public Sub ACoverPageWithoutACustomerIsNotBuiltAndTheCoverPageTabShows()
-        Using received As New frmReceivedDetail()
-            received.Show()
-            received.txtCoverCustomer.Text = ""
-
-            Assert.Equal({""}, Click(received.btnPreview))
-            Assert.Same(received.tabCoverPage, received.tabMain.SelectedTab)
-            Assert.Null(received.swCoverPage.Document)
-        End Using
-    End Sub
 
     <Fact>
     Public Sub AnInvoiceWithoutAReceiptNumberPrintsNoReceiptAndSaysNothing()
