@@ -300,6 +300,11 @@ Friend Module WindowActions
     ''' forgets the default instances, so the next test starts without them.
     ''' </summary>
     Friend Sub CloseAll()
+        ' Closing the received entry window reruns its totals, which never end here (see
+        ' ReceivedTests), so it goes before the main window closes its children.
+        For Each entry As frmReceivedDetail In Application.OpenForms.OfType(Of frmReceivedDetail)().ToArray()
+            entry.Dispose()
+        Next
         Dim main As frmMain = Application.OpenForms.OfType(Of frmMain)().FirstOrDefault()
         If main IsNot Nothing Then
             AppFlags.CloseCheck = True
