@@ -21,29 +21,16 @@ Public Class ReceiptReportTests
         RemoveHandler Application.ThreadException, _onError
     End Sub
 
-    ' Clicks the button and closes each message box it shows, as the user's OK would; returns
-    ' their captions.
-    Private Shared Function Click(ByVal button As Button) As List(Of String)
-        Dim captions As New List(Of String)
-        Using closer As New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                                            captions.Add(box.Text)
-                                            box.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-            button.PerformClick()
-        End Using
-        Return captions
-    End Function
-
     <Fact>
     Public Sub AnInvoiceWithoutAReceiptNumberPrintsNoReceiptAndSaysNothing()
         Using invoice As New frmInvoiceDetail()
             invoice.Show()
 
-            Assert.Empty(Click(invoice.PrintButton))
+            ' Any window the click showed is closed, as the user's Cancel would, and kept.
+            Using answers As New ModalAnswers(False)
+                invoice.PrintButton.PerformClick()
+                Assert.Empty(answers.Shown)
+            End Using
             Assert.NotSame(invoice._printTabItem, invoice._invoiceTabs.SelectedTab)
             Assert.Null(invoice._viewerOne.Document)
         End Using
