@@ -128,6 +128,7 @@ Public Class frmLocateDB
             Me.Close()
             End
         End Try
+        DatabaseModule.LabelText = MdbLocationBox.Text
         ' ShowDialog blocks, so this form closes only after the login dialog returns.
         frmLogin.ShowDialog()
         Application.DoEvents()

@@ -19,17 +19,32 @@ Partial Public Class frmMain
     Friend WithEvents Worker As System.ComponentModel.BackgroundWorker
 
     ''' <summary>
-    ''' At start the licence state and the style are read from the registry, and the connection is
-    ''' built on the database path the program keeps; its settings are read only when that file is there.
+    ''' At start the located database path is read from Dbsource.ini, the licence state and the
+    ''' style from the registry, the print margins from the settings, and the connection is built
+    ''' on the database path the program keeps; its settings are read only when that file is there.
     ''' </summary>
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadLocatedDatabase()
         Dim hasDatabase As Boolean = LoadLicenseState()
+        AppFlags.LoadMargins()
         ApplyStyleSettings()
         DatabaseModule.Connection = DatabaseModule.OpenConnection(DatabaseModule.LabelText)
         If hasDatabase Then DatabaseModule.LoadSettings()
     End Sub
 
 #Region "Private Methods"
+    ''' <summary>
+    ''' The database that Setup's Locate DB kept in Dbsource.ini beside the program, read as that
+    ''' window reads it; without the file the kept path stays as it is.
+    ''' </summary>
+    Private Sub ReadLocatedDatabase()
+        Dim iniPath As String = StringDateHelpers.NormalizeText(Application.StartupPath) & "\Dbsource.ini"
+        If Dir(iniPath, FileAttribute.Normal) = "" Then Exit Sub
+        Dim located As New IniFile
+        located.Load(iniPath, False)
+        DatabaseModule.LabelText = located.GetSection("Database").GetKey("Source").Value
+    End Sub
+
     ''' <summary>
     ''' Returns True only when the path stored as LastUsername names an existing file; Dir returns
     ''' an empty string when nothing matches. Writing under LocalMachine needs administrator rights,

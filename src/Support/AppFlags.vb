@@ -36,8 +36,57 @@ Friend NotInheritable Class AppFlags
     ''' </summary>
     Friend Shared PrintMarginTop, PrintMarginBottom, PrintMarginLeft, PrintMarginRight As Double
     Friend Shared Top5Layer1, Top5Layer2, Top6Layer1, Top6Layer2 As Double
-    Friend Shared MarginLeft, HeightAdjustment, VerticalOffset As Double
-    Friend Shared TopOffset As Single
+    ''' <summary>
+    ''' The margins that frmSetMargin keeps, under the names the layered receipts read: the
+    ''' 5-layer receipt's page top (1st layer) and field offset (2nd layer), the 6-layer receipt's
+    ''' page top (1st layer) and left offset (2nd layer).
+    ''' </summary>
+    Friend Shared Property VerticalOffset As Double
+        Get
+            Return Top5Layer1
+        End Get
+        Set(ByVal value As Double)
+            Top5Layer1 = value
+        End Set
+    End Property
+
+    Friend Shared Property TopOffset As Single
+        Get
+            Return CSng(Top5Layer2)
+        End Get
+        Set(ByVal value As Single)
+            Top5Layer2 = value
+        End Set
+    End Property
+
+    Friend Shared Property HeightAdjustment As Double
+        Get
+            Return Top6Layer1
+        End Get
+        Set(ByVal value As Double)
+            Top6Layer1 = value
+        End Set
+    End Property
+
+    Friend Shared Property MarginLeft As Double
+        Get
+            Return Top6Layer2
+        End Get
+        Set(ByVal value As Double)
+            Top6Layer2 = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Reads back the margins that frmSetMargin saved in the "Margin" settings; a margin never
+    ''' saved stays 0.
+    ''' </summary>
+    Friend Shared Sub LoadMargins()
+        Top5Layer1 = CDbl(SettingsStore.ReadValue("Margin", "Top5Layer1", "0"))
+        Top5Layer2 = CDbl(SettingsStore.ReadValue("Margin", "Top5Layer2", "0"))
+        Top6Layer1 = CDbl(SettingsStore.ReadValue("Margin", "Top6Layer1", "0"))
+        Top6Layer2 = CDbl(SettingsStore.ReadValue("Margin", "Top6Layer2", "0"))
+    End Sub
     ''' <summary>
     ''' Choices and keys the windows pass to one another.
     ''' </summary>

@@ -94,6 +94,8 @@ Public Class SetupTests
 
         Assert.Equal({"Login"}, titles)
         Assert.Equal({"[Database]", "Source=" & chosen}, File.ReadAllLines(_ini).Where(Function(l) l <> ""))
+        ' The located file is the one the program uses from now on.
+        Assert.Equal(chosen, DatabaseModule.LabelText)
         Assert.False(window.Visible)
     End Sub
 

@@ -1,0 +1,48 @@
+-- The program's database (Database\Billxpress.mdb beside the program), made by the build from
+-- this script. It holds the tables and columns that the program's plain SQL and plain column
+-- reads name, one CREATE TABLE per table; a window that names more adds them here.
+
+-- frmCustomer's price list query (Customer, CustomerPrice, Unit, Product).
+CREATE TABLE Customer (customerid INTEGER PRIMARY KEY);
+CREATE TABLE CustomerPrice (CustomerPriceID INTEGER PRIMARY KEY, customerid INTEGER, productID INTEGER, unitId INTEGER, displayUnit INTEGER, CustomerPrice DOUBLE, unitContent DOUBLE, fromqty DOUBLE, Toqty DOUBLE, ManualAmount DOUBLE, IsDeleted BIT);
+CREATE TABLE Unit (unitId INTEGER PRIMARY KEY, unitname VARCHAR(50));
+CREATE TABLE Product (ProductID INTEGER PRIMARY KEY, ProductName VARCHAR(255), ManualAddingProductNamer VARCHAR(255), ManualQtyProductNama VARCHAR(255), IsDiscontinued BIT, IsDeleted BIT);
+
+-- frmUser's login and user name checks.
+CREATE TABLE tblUser (LoginName VARCHAR(50), UserName VARCHAR(255));
+
+-- frmProduct's count and code/name lookups.
+CREATE TABLE tblProduct (P_ID INTEGER PRIMARY KEY, P_Code VARCHAR(50), P_Name VARCHAR(255));
+
+-- frmSupplier's list, search and save (AppGlobal's supplier columns).
+CREATE TABLE tblSupplier (SupplierID VARCHAR(50) PRIMARY KEY, SupplierName VARCHAR(255), Address VARCHAR(255), Address2 VARCHAR(255), Address3 VARCHAR(255), Phone VARCHAR(50), Fax VARCHAR(50), Contact VARCHAR(255), Mobile VARCHAR(50), Email VARCHAR(255), AllBook INTEGER, District VARCHAR(255), State VARCHAR(255), Zip VARCHAR(50), Prefix VARCHAR(50), GroupDistinct VARCHAR(255));
+
+-- frmReceivedMain's locked-entry count and its list.
+CREATE TABLE Received (ReceivedID INTEGER PRIMARY KEY, ReceivedNo VARCHAR(50), Locked BIT);
+
+-- frmQuotationMain's list and count.
+CREATE TABLE QOTHD (ID INTEGER PRIMARY KEY, HNMBR VARCHAR(50), HRECN VARCHAR(255), HCANO VARCHAR(255), HTotalAfterDis DOUBLE, HTAXV DOUBLE, HTotalNet DOUBLE, HOPDT DATETIME, HBRAC INTEGER);
+
+-- frmQuotationDetail's quotation summary, requisition lookup, price lists and billing names.
+CREATE TABLE Quotation (ID INTEGER PRIMARY KEY, ReqID INTEGER, ExpectedDeliveryDate DATETIME);
+CREATE TABLE Requisition (ID INTEGER PRIMARY KEY, ReqNo INTEGER);
+CREATE TABLE tblPriceList (PriceListID INTEGER PRIMARY KEY, PriceListName VARCHAR(255), CustomerID INTEGER);
+CREATE TABLE tblBillingName (BillingID INTEGER PRIMARY KEY, BillingName VARCHAR(255), CustomerID INTEGER);
+
+-- frmQuotationToInvoice's quotation list.
+CREATE TABLE Transactions (TransactionId INTEGER PRIMARY KEY, TransactionDate DATETIME, TransactionNo VARCHAR(50), CustomerId INTEGER, TotalAmount DOUBLE, BillingAddress VARCHAR(255), ReceivableAmount DOUBLE, TransactionTypeId INTEGER, IsQuotation BIT);
+CREATE TABLE Customers (CustomerId INTEGER PRIMARY KEY, CustomerName VARCHAR(255), CompanyName VARCHAR(255), Mobile VARCHAR(50));
+
+-- frmCashMain's packed items and its open orders.
+CREATE TABLE tblSales (ItemID INTEGER, Particulars VARCHAR(255), PackedQuantity DOUBLE, Pack INTEGER, Status VARCHAR(20), BillNumberFull INTEGER);
+CREATE TABLE tblItemMaster (ItemID INTEGER PRIMARY KEY, ItemNameTamil VARCHAR(255));
+CREATE TABLE REAL_SalesOrders (SALESORDER_OrderID INTEGER PRIMARY KEY, SALESORDER_OrderNumber VARCHAR(50), SALESORDER_CustomerName VARCHAR(255), SALESORDER_OrderDate DATETIME, SALESORDER_DeliveryDate DATETIME, SALESORDER_DueDate DATETIME, SALESORDER_PaidAmount DOUBLE, SALESORDER_NetAmount DOUBLE, SALESORDER_MadeByUserID INTEGER, SALESORDER_BaysID INTEGER);
+CREATE TABLE REAL_View_Employees (EmployeeID INTEGER PRIMARY KEY, EmployeeNAME VARCHAR(255));
+
+-- frmCashToInvoice's article list.
+CREATE TABLE tbItem (ITM_ID INTEGER PRIMARY KEY, ITM_Designation1 VARCHAR(255), ITM_StockQuantity DOUBLE, ITM_ReservedQuantity DOUBLE, ITM_IsStockManaged BIT);
+CREATE TABLE tbItemxClient (ITCL_ITMID INTEGER, ITCL_CLTID INTEGER, ITCL_DefaultPrice DOUBLE);
+
+-- The invoice bill tables that the main window's upgrade checks for (QC's scripts).
+CREATE TABLE InvBill (Id INTEGER PRIMARY KEY, Num INTEGER, NumberBill VARCHAR(50), BillDate DATETIME, AmountTotal DOUBLE, [Currency] VARCHAR(10));
+CREATE TABLE InvBillDetail (Id INTEGER PRIMARY KEY, NumberBill VARCHAR(50), itemcd VARCHAR(50), description VARCHAR(255), billdate DATETIME, duedate DATETIME, paiddate DATETIME, ispaid BIT, billamt DOUBLE, paidamt DOUBLE, balamt DOUBLE, selected BIT);
