@@ -64,7 +64,7 @@ Partial Public Class frmMain
         frm.Activate()
     End Sub
     '
-    Private Sub OnUserMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemUserData.Click
+    Private Sub OnUserMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemUserData.Click, itemUser.Click
 
         AppFlags.InputRef = False
 
@@ -103,7 +103,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub OnHelpMenuClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnHelpMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemHelp.Click
         ' The relative path is resolved against the current working directory. Process.Start
         ' throws if the file cannot be found.
         Dim oProcess As Process = Process.Start("Help.chm")

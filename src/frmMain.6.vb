@@ -14,7 +14,7 @@ Partial Public Class frmMain
         Dim blah As Process = Process.Start(StringTable2.GetString(177819))
     End Sub
 
-    Private Sub LoadWindowSettings(sender As Object, e As System.EventArgs)
+    Private Sub LoadWindowSettings(sender As Object, e As System.EventArgs) Handles swToolBar.ValueChanged
         If BarcodeReader.Invoke(Me.barManager) Then
             QuinceHolder.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82980) <> 0)
             _isInitialized = ResourceReader.ReadInt32(82984) <> 0

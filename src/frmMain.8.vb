@@ -109,6 +109,21 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' The registration window; its check stays closed until a valid key is entered there.
+    ''' </summary>
+    Private Sub ShowRegister(sender As Object, e As EventArgs) Handles itemRegister.Click
+        RegisterFormHolder.RegisterForm = My.Forms.frmRegister
+        Dim result As DialogResult = RegisterFormHolder.RegisterForm.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Exit closes the main window, so that its closing asks and logs out as OnFormClosing says.
+    ''' </summary>
+    Private Sub CloseMainWindow(sender As Object, e As EventArgs) Handles itemExit.Click
+        Me.Close()
+    End Sub
+
     Private Sub ConfirmSave(sender As Object, e As EventArgs) Handles itemBackup.Click
         Dim Result As DialogResult = frmBackupDB.ShowDialog()
     End Sub
@@ -130,7 +145,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub OpenBarcodeMain(sender As Object, e As EventArgs) Handles itemBarcode.Click
+    Private Sub OpenBarcodeMain(sender As Object, e As EventArgs) Handles itemBarcode.Click, itemBarcodeA5.Click, ButtonItem23.Click
         InvBtnVB = 1
         If Application.OpenForms.OfType(Of frmBarcodeMain).Any Then
             With frmBarcodeMain

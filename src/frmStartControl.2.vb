@@ -14,7 +14,9 @@ Partial Class frmStartControl
 
     Private WithEvents TileCashToInvoice As DevComponents.DotNetBar.Metro.MetroTileItem
 
-    Private Sub LayoutStartPanels(sender As Object, e As EventArgs)
+    Private Sub LayoutStartPanels(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The panels are centred in this window.
+        Support.ReportContext.ActiveDocument.Current = Me
         Dim panel As TableLayoutPanel = ItemPanelSum
         Dim location As Point = Nothing
         ' Integer division drops the remainder, so an odd difference lands the panel one pixel
@@ -38,7 +40,7 @@ Partial Class frmStartControl
         Support.XericHolder.Execute(Me)
     End Sub
 
-    Private Sub ApplyFormSettings(sender As Object, e As EventArgs)
+    Private Sub ApplyFormSettings(sender As Object, e As EventArgs) Handles MyBase.Load
         ' CByte raises OverflowException if the stored value is outside 0 to 255, so the character
         ' set entry must stay in byte range.
         Support.FuelHolder.Execute(Support.LocaleHolder.Execute(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(134272), CType(Support.ResourceReader.ReadInt32(134276), FontStyle), CType(Support.ResourceReader.ReadInt32(134280), GraphicsUnit), CByte(Support.ResourceReader.ReadInt32(134284))))

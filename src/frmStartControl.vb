@@ -464,5 +464,15 @@ Partial Public Class frmStartControl
         CType(Me.PicMaximize, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
+        ' The other pieces name the sum panel and its three figures once more; those names refer
+        ' to the same instances: cash and the daily sales in the first panel, quotations and the
+        ' weekly sales in the second, invoices and the monthly sales in the third.
+        Me.itemPanelSum = Me.TableLayoutPanel1
+        Me.lblSumCash = Me.LblCaption
+        Me.lblDailySales = Me.LblCaption
+        Me.lblSumQuotation = Me.LblCaption1
+        Me.lblWeeklySales = Me.LblCaption1
+        Me.lblSumInvoice = Me.LblCaption3
+        Me.lblMonthlySales = Me.LblCaption3
     End Sub
 End Class
