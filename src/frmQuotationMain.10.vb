@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmQuotationMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub ProcessQuotationLines(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProcessQuotationLines(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemDelete.Click
         Dim nQuotationId As Long
 
         If gvOrderView.RowCount = 0 Then
@@ -52,7 +52,7 @@ Partial Public Class frmQuotationMain
 
     End Sub
 
-    Private Sub HandleGridClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleGridClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuotationGridView.Click
         If TryCast(gcOrder.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = 0 Then Exit Sub
         Dim gvView As DevExpress.XtraGrid.Views.Grid.GridView
         gvView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)

@@ -460,6 +460,8 @@ Partial Class frmQuotationMain
         '
         Me.QuotationGridView.GridControl = Me.QuotationGrid
         Me.QuotationGridView.Name = "QuotationGridView"
+        Me.QuotationGridView.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, "prneprRate")
+        Me.QuotationGridView.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, "prnefnTotalAmount")
         '
         'LayoutPanel
         '
@@ -474,6 +476,10 @@ Partial Class frmQuotationMain
         Me.LayoutPanel.Controls.Add(Me.chkSearchProduct)
         Me.LayoutPanel.Controls.Add(Me.dtpDateBegin)
         Me.LayoutPanel.Controls.Add(Me.dtpDateEnd)
+        Me.btnSearchDate = New System.Windows.Forms.Button()
+        Me.btnSearchDate.Name = "btnSearchDate"
+        Me.btnSearchDate.Text = "Search"
+        Me.LayoutPanel.Controls.Add(Me.btnSearchDate)
         Me.LayoutPanel.Controls.Add(Me.cmbCustomer)
         Me.LayoutPanel.Controls.Add(Me.firstOptionItem)
         Me.LayoutPanel.Controls.Add(Me.secondOptionItem)
@@ -513,7 +519,17 @@ Partial Class frmQuotationMain
         Me.secondOptionItem.AutoSize = True
         Me.itemEdit.Name = "itemEdit"
         Me.itemDelete.Name = "itemDelete"
-        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemEdit, Me.itemDelete})
+        Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemExportXLS.Name = "itemExportXLS"
+        Me.itemExportXLS.Text = "Excel"
+        Me.btnItemGroupDateQuotation = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnItemGroupDateQuotation.Name = "btnItemGroupDateQuotation"
+        Me.btnItemGroupDateQuotation.Text = "By date"
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemEdit, Me.itemDelete, Me.itemExportXLS, Me.btnItemGroupDateQuotation})
+        ' The list's toolbar and count labels under the names that the delete and export code uses.
+        Me.MainToolbar = Me.MetroToolbar1
+        Me.TotalLabel = Me.lblRecordCount
+        Me.StatusLabel = Me.lblInfo
         Me.Controls.Add(Me.QuotationGrid)
         Me.Controls.Add(Me.LayoutPanel)
         Me.Controls.Add(Me.grpFilter)

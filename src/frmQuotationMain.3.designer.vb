@@ -23,7 +23,7 @@ Partial Class frmQuotationMain
     Friend WithEvents DescriptionTextBox As System.Windows.Forms.TextBox
     Friend WithEvents QuotationGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents QuotationGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents StatusLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents PreviewItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents EmailItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents AttachItem As DevComponents.DotNetBar.ButtonItem

@@ -187,7 +187,7 @@ Partial Public Class frmQuotationMain
         GridView3.Columns("G_QxP").SummaryItem.DisplayFormat = "{0:n2}"
         GridView3.Columns("G_TDiscount").SummaryItem.DisplayFormat = "{0:n2}"
         GridView3.Columns("G_QxP_D").SummaryItem.DisplayFormat = "{0:n2}"
-        GridView3.Columns("G_THT").SummaryItem.DisplayFormat = "{0:n2}"
+        GridView3.Columns("G_THVA").SummaryItem.DisplayFormat = "{0:n2}"
 
         GridView3.Columns("G_VAT").SummaryItem.DisplayFormat = "{0:n2}"
         GridView3.Columns("G_TTTC").SummaryItem.DisplayFormat = "{0:n2}"

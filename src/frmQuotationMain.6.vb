@@ -14,7 +14,7 @@ Imports Support
 Partial Public Class frmQuotationMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnSaveButtonClick(sender As Object, e As EventArgs) Handles btnQuery.Click
+    Private Sub OnSaveButtonClick(sender As Object, e As EventArgs) Handles btnQuery.Click, Me.Load
         Try
             ' The same item-wise or quotation-wise branch appears in OnQuantityKeyPress, so a
             ' change to one should be made in both. Columns and summaries are configured only
@@ -106,7 +106,7 @@ Partial Public Class frmQuotationMain
         ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106716) <> 0)
     End Sub
 
-    Private Sub OnConfigureGroupSummary(sender As Object, e As EventArgs)
+    Private Sub OnConfigureGroupSummary(sender As Object, e As EventArgs) Handles btnItemGroupDateQuotation.Click
         Dim result As System.Windows.Forms.DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         Dim summaryItem As GridGroupSummaryItem
         Dim footerItem As GridGroupSummaryItem

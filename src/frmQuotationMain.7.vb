@@ -5,7 +5,7 @@ Imports Support
 Partial Public Class frmQuotationMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub LoadQuotationData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadQuotationData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchDate.Click
         Dim rowCounter, recordCount As Long
         DatabaseModule.SqlText = "" & CStr(RecordStore.Defaults.Setting) & "" & FormatMyDate(dtpFrom.Value) & "" & FormatMyDate(dtpTo.Value) & ""
         _quotationTable = New DataTable()

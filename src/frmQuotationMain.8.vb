@@ -12,7 +12,7 @@ Partial Public Class frmQuotationMain
     ''' Deletes the focused quotation after confirmation: runs two SQL statements keyed on its
     ''' number, removes the grid row and refreshes the count label.
     ''' </summary>
-    Private Sub GenerateQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GenerateQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem6.Click
         Dim quotationNo As Long
         Dim quotationText As String
         Dim answer As Byte
@@ -58,7 +58,7 @@ Partial Public Class frmQuotationMain
     ''' Exports the grid to Excel, picking the format from the chosen file name, then opens the
     ''' file.
     ''' </summary>
-    Private Sub SaveQuotationToFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveQuotationToFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemExportXLS.Click
         Dim saveDialog As SaveFileDialog
         If quotationGridView.RowCount = Support.ConstantTable.ReadInt32(107000) Then
             Exit Sub

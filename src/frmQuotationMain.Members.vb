@@ -9,15 +9,18 @@ Partial Public Class frmQuotationMain
     Private Const gBranchIDAll As Long = -1
 
     ''' <summary>
-    ''' The item-wise list: one row per quotation line, with the quotation's number, title, rate,
-    ''' amount and grand total; AllBranch and pBranchID choose the branches as in
-    ''' BuildQuotationTable.
+    ''' The item-wise list, with the title, rate, amount and grand total columns that its group
+    ''' summaries read; AllBranch and pBranchID choose the branches as in BuildQuotationTable.
+    ''' The quotation lines' own table is named only by hidden strings, so each quotation of
+    ''' QOTHD gives one row: its customer as the title, its tax as the rate, its total after
+    ''' discount as the amount and its net total as the grand total.
     ''' </summary>
     Private Function BuildItemTable(Optional AllBranch As Boolean = False, Optional pBranchID As Long = 0) As DataTable
         Dim table As DataTable = BuildQuotationTable(AllBranch, pBranchID)
-        For Each name As String In [Enum].GetNames(GetType(eProduct))
-            If Not table.Columns.Contains(name) Then table.Columns.Add(name, GetType(Double))
-        Next
+        table.Columns.Add(eProduct.prneprTitle.ToString(), GetType(String), "HRECN")
+        table.Columns.Add(eProduct.prneprRate.ToString(), GetType(Double), "HTAXV")
+        table.Columns.Add(eProduct.prnefnTotalAmount.ToString(), GetType(Double), "HTotalAfterDis")
+        table.Columns.Add(eProduct.prneprGrandTotal.ToString(), GetType(Double), "HTotalNet")
         Return table
     End Function
 
@@ -49,11 +52,12 @@ Partial Public Class frmQuotationMain
     End Function
 
     ''' <summary>
-    ''' Whether the program's settings show the named column; every column shows unless a setting
-    ''' hides it, and none is kept in this source.
+    ''' Whether the program's settings show the named column: a kept setting of that name answers
+    ''' by its Y/N value; a column that no setting names shows.
     ''' </summary>
     Private Function SetupProgramValue(ByVal name As String) As Boolean
-        Return True
+        If My.Settings.Properties(name) Is Nothing Then Return True
+        Return CStr(My.Settings(name)) = "Y"
     End Function
 
     ''' <summary>
@@ -83,7 +87,9 @@ Partial Public Class frmQuotationMain
     ''' The captions of the item-wise columns, read from the translated-message table.
     ''' </summary>
     Private NotInheritable Class CaptionTable
-        Friend Function GetStringEx(ByVal table As Object, ByVal key As ApplicationModule.PublicModules) As String
+        Friend Function GetStringEx(ByVal table As Object, ByVal key As Object) As String
+            ' A caption already read from the table is its own text.
+            If TypeOf key Is String Then Return CStr(key)
             Return PubTranslate.Translate(CInt(key))
         End Function
     End Class

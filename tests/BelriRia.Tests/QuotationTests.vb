@@ -15,7 +15,7 @@ Public Class QuotationTests
     Public Sub New()
         ' An unregistered copy, as the program starts.
         AppFlags.IsQuietMode = True
-        _db.DoSQL("CREATE TABLE QOTHD (ID INTEGER PRIMARY KEY, HNMBR TEXT)")
+        _db.DoSQL("CREATE TABLE QOTHD (ID INTEGER PRIMARY KEY, HNMBR TEXT, HRECN TEXT, HCANO TEXT, HTotalAfterDis REAL, HTAXV REAL, HTotalNet REAL, HOPDT DATETIME, HBRAC INTEGER DEFAULT 0)")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -24,7 +24,7 @@ Public Class QuotationTests
 
     Private Function OpenQuotationList(ByVal quotations As Integer) As frmQuotationMain
         For i As Integer = 1 To quotations
-            _db.DoSQL("INSERT INTO QOTHD (HNMBR) VALUES ('Q" & i & "')")
+            _db.DoSQL("INSERT INTO QOTHD (HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT) VALUES ('Q" & i & "', 'Customer " & i & "', 100, 10, 110, '2026-01-01')")
         Next
         Dim list As frmQuotationMain = Global.BelriRia.My.MyProject.Forms.frmQuotationMain
         list.MdiParent = _session.Main
@@ -63,6 +63,42 @@ Public Class QuotationTests
 
         Assert.Equal({"Quotation"}, _session.Messages.Shown)
         Assert.Empty(OpenQuotations())
+    End Sub
+
+    <Fact>
+    Public Sub TheQuotationItemOpensTheListWithTheSavedQuotations()
+        _db.DoSQL("INSERT INTO QOTHD (HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT) VALUES ('Q1', 'Acme', 100, 10, 110, '2026-01-01')")
+        _db.DoSQL("INSERT INTO QOTHD (HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT, HBRAC) VALUES ('Q2', 'Other branch', 1, 1, 2, '2026-01-01', -1)")
+
+        MainWindowSession.Click(_session.Main.itemQuotation)
+
+        Dim list As frmQuotationMain = Application.OpenForms.OfType(Of frmQuotationMain)().Single()
+        Assert.Equal(1, list.QuotationGridView.RowCount)
+        Assert.Equal("Acme", list.QuotationGridView.GetRowCellValue(0, "prneprTitle"))
+        Assert.Equal(110.0, list.QuotationGridView.GetRowCellValue(0, "prneprGrandTotal"))
+        Assert.Empty(_session.Messages.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteInAnUnregisteredCopyShowsTheEditionMessageAndKeepsTheQuotation()
+        Dim list As frmQuotationMain = OpenQuotationList(1)
+
+        MainWindowSession.Click(list.ButtonItem6)
+        MainWindowSession.Click(list.itemDelete)
+
+        Assert.Equal(2, _session.Messages.Shown.Count)
+        Assert.Equal(1, list.QuotationGridView.RowCount)
+        Assert.Equal(1, _db.Exec_Count("Select Count(ID) From QOTHD"))
+    End Sub
+
+    <Fact>
+    Public Sub ExportAndPrintAskForTheFileOnTheListsToolbar()
+        Dim list As frmQuotationMain = OpenQuotationList(1)
+        Using answers As New ModalAnswers(False)
+            MainWindowSession.Click(list.itemExportXLS)
+            MainWindowSession.Click(list.ButtonItem37)
+            Assert.Equal({"DialogForm", "DialogForm"}, answers.Shown)
+        End Using
     End Sub
 
     Private Function OpenNewQuotation() As frmQuotationDetail
