@@ -398,6 +398,10 @@ Partial Class frmInvBillMain
         Me.gridViewBillDetails.OptionsView.EnableAppearanceEvenRow = True
         Me.gridViewBillDetails.OptionsView.EnableAppearanceOddRow = True
         Me.gridViewBillDetails.OptionsView.ShowGroupPanel = False
+        ' The bill's item-line columns that ConfigureGridColumns sets up by field name.
+        For Each itemField As String In New String() {"ItmName", "NoOfItm1", "NoOfItm2", "LineVal", "VatPercent", "LineDsc", "PriceNoVat", "TotNoVat", "PriceVat", "TotalNoVAT", "Currency", "APUSVal", "ItemCode", "ItmClass", "VatExVal", "VatExNum", "Stamp", "StampCode", "StampPerc", "StampAmount", "RecItem01", "GroupCode", "CustomItem", "ItemBarCode"}
+            Me.gridViewBillDetails.Columns.AddField(itemField)
+        Next
         Me.gridViewBillDetails.RowHeight = 30
         '
         'btnPrintClientBarcode

@@ -83,6 +83,8 @@ Partial Public Class frmInvBillMain
 
         ' This call is required by the designer.
         InitializeComponent()
+        ' The bill lines' table that the date search reads (its view and key column name it).
+        Support.RecordStore.Defaults.InvoiceTable = "gdn_invoice_dtl"
 
     End Sub
 End Class
