@@ -23,6 +23,17 @@ Partial Public Class frmInvBillDetail
     Private Sub HandleGridCellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellContentClick
     End Sub
 
+    ''' <summary>
+    ''' A double-click on the first column's header opens the caption and font window on it
+    ''' (language "0": the first-language view).
+    ''' </summary>
+    Private Sub EditDetailCaption(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ItemsGrid.ColumnHeaderMouseDoubleClick
+        If e.ColumnIndex <> 0 Then Exit Sub
+        DatabaseModule.Caption = "0"
+        Dim detail As New frmDetail()
+        detail.ShowDialog(Me)
+    End Sub
+
     Private Sub ShowDatePickerForCell(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellClick
         Dim myRect As Rectangle
         ' The cases are column positions counted from a base offset, not raw column indexes.

@@ -34,11 +34,13 @@ Partial Public Class frmInvBillDetail
 			BtnDelete.Enabled = True
 			BtnSave.Enabled = True
 		Else
+			Call SetPropertiesToUI()
 			With My.Forms.frmInvBillMain
 				' The main list must have a focused row whose first column converts to a Long;
 				' otherwise the conversion throws and the load stops here.
 				_loadedMarker = CLng(.IcodgvData.GetRowCellValue(.IcodgvData.FocusedRowHandle, .IcodgvData.Columns(0)).ToString())
 			End With
+			Call RecordToScreen()
 			Me.Refresh()
 			BtnDelete.Visible = False
 			BtnDelete.Enabled = False

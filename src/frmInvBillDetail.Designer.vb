@@ -61,10 +61,12 @@ Partial Class frmInvBillDetail
         Me.txtInstRecTel = New System.Windows.Forms.TextBox()
         Me.txtInvoiceDocNo = New System.Windows.Forms.TextBox()
         Me.txtInvTotal = New System.Windows.Forms.TextBox()
-        Me.txtInvTotalBeforDisc = New System.Windows.Forms.TextBox()
+        ' The printed bill's totals before discount, with tax and after discount are the
+        ' window's own bill, VAT and with-VAT totals.
+        Me.txtInvTotalBeforDisc = Me.txtTotalBill
         Me.txtTotalDiscValue = New System.Windows.Forms.TextBox()
-        Me.txtInvTotalAftertDisc = New System.Windows.Forms.TextBox()
-        Me.txtInvTotalTax = New System.Windows.Forms.TextBox()
+        Me.txtInvTotalAftertDisc = Me.txtTotalWith
+        Me.txtInvTotalTax = Me.txtTotalVat
         Me.txtInvBuyPrice = New System.Windows.Forms.TextBox()
         Me.txtInvMarketingPrice = New System.Windows.Forms.TextBox()
         Me.txtBuyCurr = New System.Windows.Forms.TextBox()
@@ -246,10 +248,7 @@ Partial Class frmInvBillDetail
         Me.DetailPanel.Controls.Add(Me.txtInstRecTel)
         Me.DetailPanel.Controls.Add(Me.txtInvoiceDocNo)
         Me.DetailPanel.Controls.Add(Me.txtInvTotal)
-        Me.DetailPanel.Controls.Add(Me.txtInvTotalBeforDisc)
         Me.DetailPanel.Controls.Add(Me.txtTotalDiscValue)
-        Me.DetailPanel.Controls.Add(Me.txtInvTotalAftertDisc)
-        Me.DetailPanel.Controls.Add(Me.txtInvTotalTax)
         Me.DetailPanel.Controls.Add(Me.txtInvBuyPrice)
         Me.DetailPanel.Controls.Add(Me.txtInvMarketingPrice)
         Me.DetailPanel.Controls.Add(Me.txtBuyCurr)
@@ -605,35 +604,14 @@ Partial Class frmInvBillDetail
         Me.txtInvTotal.Name = "txtInvTotal"
         Me.txtInvTotal.Size = New System.Drawing.Size(150, 24)
         Me.txtInvTotal.TabIndex = 40
-        '
-        'txtInvTotalBeforDisc
-        '
-        Me.txtInvTotalBeforDisc.Location = New System.Drawing.Point(808, 174)
-        Me.txtInvTotalBeforDisc.Name = "txtInvTotalBeforDisc"
-        Me.txtInvTotalBeforDisc.Size = New System.Drawing.Size(150, 24)
-        Me.txtInvTotalBeforDisc.TabIndex = 41
-        '
+                '
         'txtTotalDiscValue
         '
         Me.txtTotalDiscValue.Location = New System.Drawing.Point(8, 202)
         Me.txtTotalDiscValue.Name = "txtTotalDiscValue"
         Me.txtTotalDiscValue.Size = New System.Drawing.Size(150, 24)
         Me.txtTotalDiscValue.TabIndex = 42
-        '
-        'txtInvTotalAftertDisc
-        '
-        Me.txtInvTotalAftertDisc.Location = New System.Drawing.Point(168, 202)
-        Me.txtInvTotalAftertDisc.Name = "txtInvTotalAftertDisc"
-        Me.txtInvTotalAftertDisc.Size = New System.Drawing.Size(150, 24)
-        Me.txtInvTotalAftertDisc.TabIndex = 43
-        '
-        'txtInvTotalTax
-        '
-        Me.txtInvTotalTax.Location = New System.Drawing.Point(328, 202)
-        Me.txtInvTotalTax.Name = "txtInvTotalTax"
-        Me.txtInvTotalTax.Size = New System.Drawing.Size(150, 24)
-        Me.txtInvTotalTax.TabIndex = 44
-        '
+                '
         'txtInvBuyPrice
         '
         Me.txtInvBuyPrice.Location = New System.Drawing.Point(488, 202)
