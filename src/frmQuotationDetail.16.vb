@@ -70,12 +70,12 @@ Partial Public Class frmQuotationDetail
     Private Sub OnCloseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
-    Private Sub OnCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked Then grdBatch.Columns("").Visible = True Else grdBatch.Columns("").Visible = False
         Call CalculateTotals()
     End Sub
 
-    Private Sub OnOptionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnOptionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
         ' For either state of CheckBox10, exactly one of the two columns is visible.
         If CheckBox10.Checked = True Then
             grdBatch.Columns("").Visible = True
@@ -100,7 +100,7 @@ Partial Public Class frmQuotationDetail
 
 
     End Sub
-    Private Sub OnStatusChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnStatusChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Statuses 0 to 2 share width 100. Other indexes, including -1 when nothing is selected,
         ' keep the current width.
         Select Case ComboBox1.SelectedIndex

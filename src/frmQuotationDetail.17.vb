@@ -65,7 +65,7 @@ Partial Public Class frmQuotationDetail
 
     End Sub
 
-    Private Sub LoadComboData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadComboData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboBillingName.DoubleClick
         Dim objChanged As DialogResult
 
         DatabaseModule.Caption = mconQueryNone
@@ -130,7 +130,7 @@ Partial Public Class frmQuotationDetail
         End If
     End Sub
 
-    Private Sub LoadPriceComboData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadPriceComboData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPriceList.DoubleClick
         Dim objChanged As DialogResult
 
         DatabaseModule.Caption = "Price List"
@@ -170,7 +170,7 @@ Partial Public Class frmQuotationDetail
         End If
     End Sub
 
-    Private Sub UpdateButtonStates(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateButtonStates(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPriceList.TextChanged
         ' This is an exact, case-sensitive match. Save and Print are always opposite, so empty
         ' text enables Print.
         If cboPriceList.Text = "Standard" Then
@@ -207,7 +207,7 @@ Partial Public Class frmQuotationDetail
 
     End Sub
 
-    Private Sub ApplyVisibilityRules(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ApplyVisibilityRules(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkShowVat.CheckedChanged
         If Me.chkShowVat.Checked Then
             Me.detailGrid.Columns("VatPercent").Visible = True
             Me.detailGrid.Columns("VatAmount").Visible = True

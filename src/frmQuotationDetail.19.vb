@@ -3,7 +3,7 @@ Imports DevComponents.DotNetBar.Controls
 Partial Public Class frmQuotationDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub RefreshQuotationFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RefreshQuotationFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkOption.CheckedChanged
         ' Both branches handle the same five amount fields, the two extra controls and the
         ' three grid columns, in the same order. They differ only in the format entry, the
         ' flag offsets and the last step, so a control added to one branch must be added to

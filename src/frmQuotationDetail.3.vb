@@ -94,6 +94,10 @@ Partial Public Class frmQuotationDetail
             btnSave.Visible = True
             btnSave.Enabled = True
         End If
+        ' The quotation read from the list is the one whose header the window reads; a saved
+        ' one opened for editing loads into the window.
+        RecordStore.Defaults.Value = CInt(_pendingTicks)
+        If _isEditMode Then Call RefreshQuotationDetail()
 
         cmbCustomer.DropDownStyle = ComboBoxStyle.DropDownList
         chkShowAll.Enabled = True

@@ -43,7 +43,7 @@ Partial Public Class frmQuotationDetail
 
     Private Sub ExportToPdf(sender As System.Object, e As System.EventArgs)
         ' Unapproved quotations return silently here, with no message to the user.
-        If Me.cmbStatusid.SelectedValue = enmStatus.UnApprove Then Exit Sub
+        If Me.txtStatus.Tag = enmStatus.UnApprove Then Exit Sub
 
         Dim opdf As PdfExport
         Try
@@ -72,7 +72,7 @@ Partial Public Class frmQuotationDetail
     End Sub
 
     Private Sub ExportToExcel(sender As System.Object, e As System.EventArgs)
-        If Me.cmbStatusid.SelectedValue = enmStatus.UnApprove Then Exit Sub
+        If Me.txtStatus.Tag = enmStatus.UnApprove Then Exit Sub
 
         Dim opdf As PdfExport
         Dim oXls As XlsExport

@@ -114,7 +114,7 @@ Partial Class frmQuotationDetail
         VATTypeColumn.IntegralHeight = False
 
         ' VAT percentage
-        price_pro.Name = "VAT (%)"
+        price_pro.Name = "VatPercent"
         price_pro.HeaderText = "VAT (%)"
         price_pro.HeaderCell.Style.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         price_pro.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -166,7 +166,7 @@ Partial Class frmQuotationDetail
         SubTotalColumn.Visible = True
 
         ' VATColumn
-        VATColumn.Name = gs_Discount
+        VATColumn.Name = "VatAmount"
         VATColumn.HeaderText = gs_Discount
         VATColumn.Visible = False
 
@@ -192,6 +192,10 @@ Partial Class frmQuotationDetail
         CopyButtonColumn.HeaderCell.Style.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         CopyButtonColumn.DefaultCellStyle.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         CopyButtonColumn.SortMode = DataGridViewColumnSortMode.NotSortable
+        ' The unit, cash price and warranty of each line, which the printed quotation reads.
+        grid.Columns.Add("sUnit", "Unit")
+        grid.Columns.Add("curCashPrice", "Cash price")
+        grid.Columns.Add("dWrantyExp", "Warranty")
 
         ' Runs after the per-column settings, so for these columns it replaces the gi_Editable
         ' rule: checked opens unit price and locks the total without VAT, unchecked does the
@@ -199,8 +203,7 @@ Partial Class frmQuotationDetail
         If chkActivePY.Checked Then
             With grid
                 .Columns(gs_UnitPrice).ReadOnly = False
-                ' Columns(gs_Discount) resolves to the first column with that name,
-                ' DiscountColumn, and both branches leave it editable.
+                ' Both branches leave the discount column editable.
                 .Columns(gs_Discount).ReadOnly = False
                 .Columns(gs_TotalWOVAT).ReadOnly = True
             End With

@@ -13,7 +13,7 @@ Partial Public Class frmQuotationDetail
     Inherits System.Windows.Forms.Form
 
 #Region " Functions/Subs "
-    Private Sub HandleDetailKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleDetailKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgvData.KeyDown
         ' When a product form is open, this form is activated first so it is in front while the
         ' key is handled.
         Dim ProdFrmOpen As Boolean = (From P As frmProduct In My.Application.OpenForms.OfType(Of frmProduct)()).Any
@@ -77,7 +77,7 @@ Partial Public Class frmQuotationDetail
 
     End Sub
 
-    Private Sub HandleDetailKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleDetailKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles dgvData.KeyPress
         Dim ProdFrmOpen As Boolean = (From P As frmProduct In My.Application.OpenForms.OfType(Of frmProduct)()).Any
         If ProdFrmOpen = True Then Activate()
 

@@ -14,13 +14,13 @@ Partial Public Class frmQuotationDetail
 
     ' Names of the item grid's columns.
     Private Const gs_ProductCode As String = "ProductCode"
-    Private Const gs_Product As String = "Product"
-    Private Const gs_UnitPrice As String = "UnitPrice"
+    Private Const gs_Product As String = "sDes"
+    Private Const gs_UnitPrice As String = "curPrice"
     Private Const gs_Discount As String = "Discount"
     Private Const gs_VATType As String = "VATType"
-    Private Const gs_Quantity As String = "Quantity"
+    Private Const gs_Quantity As String = "iQty"
     Private Const gs_TotalWOVAT As String = "TotalWOVAT"
-    Private Const gs_TotalWVAT As String = "TotalWVAT"
+    Private Const gs_TotalWVAT As String = "curTotal"
     Private Const gs_Remove As String = "Remove"
     Private Const gs_RemoveBtn As String = "X"
     Private Const gs_InHouse As String = "InHouse"

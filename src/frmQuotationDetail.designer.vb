@@ -136,6 +136,7 @@ Partial Class frmQuotationDetail
         Me.MoveDownButton = New System.Windows.Forms.Button()
         Me.txtQuotationId = New System.Windows.Forms.TextBox()
         Me.txtCustomerName = New System.Windows.Forms.TextBox()
+        Me.txtCustomerId = New System.Windows.Forms.TextBox()
         Me.txtCustomerTaxId = New System.Windows.Forms.TextBox()
         Me.txtAddress = New System.Windows.Forms.TextBox()
         Me.txtTelephone = New System.Windows.Forms.TextBox()
@@ -356,6 +357,7 @@ Partial Class frmQuotationDetail
         Me.LayoutPanel.Controls.Add(Me.MoveDownButton)
         Me.LayoutPanel.Controls.Add(Me.txtQuotationId)
         Me.LayoutPanel.Controls.Add(Me.txtCustomerName)
+        Me.LayoutPanel.Controls.Add(Me.txtCustomerId)
         Me.LayoutPanel.Controls.Add(Me.txtCustomerTaxId)
         Me.LayoutPanel.Controls.Add(Me.txtAddress)
         Me.LayoutPanel.Controls.Add(Me.txtTelephone)
@@ -521,6 +523,10 @@ Partial Class frmQuotationDetail
         '
         Me.txtQuotationId.Name = "txtQuotationId"
         Me.txtQuotationId.TabIndex = 11
+        '
+        'txtCustomerId
+        '
+        Me.txtCustomerId.Name = "txtCustomerId"
         '
         'txtCustomerName
         '
@@ -964,6 +970,7 @@ Partial Class frmQuotationDetail
         'chkAutoCalculate
         '
         Me.chkAutoCalculate.Name = "chkAutoCalculate"
+        Me.chkAutoCalculate.Text = "Auto calculate"
         Me.chkAutoCalculate.TabIndex = 97
         Me.chkAutoCalculate.AutoSize = True
         '
