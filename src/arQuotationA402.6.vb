@@ -56,10 +56,15 @@ Partial Public Class arQuotationA402
     Private ReadOnly paramsAutoInc(AutoIncType.cESTIMATE) As AutoIncParameters
 
     ''' <summary>
-    ''' Moves the quotation numbering on, so that the next new quotation takes the following number.
+    ''' Moves the quotation numbering on once for the printed quotation, so that the next new
+    ''' quotation takes the following number; the page headers after the first leave it.
     ''' </summary>
     Private Sub incrementTypeTitleParameters()
+        If _numberTaken Then Exit Sub
+        _numberTaken = True
         RecordStore.Defaults.QuotationNo += 1
     End Sub
+
+    Private _numberTaken As Boolean
 
 End Class

@@ -1,10 +1,11 @@
 Partial Public Class arQuotationA403
     ''' <summary>
-    ''' How many detail rows print: the quotation grid's row count.
+    ''' How far the row counter may go: the quotation grid's row count, in the counter's steps of
+    ''' Add_Five, so that every grid row prints once.
     ''' </summary>
     Private ReadOnly Property v_iDefRowsFooterInvoice As Integer
         Get
-            Return Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData)
+            Return Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData) * Add_Five
         End Get
     End Property
 

@@ -26,6 +26,7 @@ Partial Public Class frmQuotationToInvoice
     ''' Whether a sales order is needed: the state of the order check box.
     ''' </summary>
     Private Function CheckEdit_IsSONeeded(ByVal isNeeded As Boolean) As Boolean
+        grpOrderInfo.Enabled = isNeeded
         Return isNeeded
     End Function
 

@@ -47,6 +47,7 @@ Public Class QuotationTests
         Assert.Equal(DockStyle.Fill, quotation.Dock)
         Assert.False(DatabaseModule.IsDataLoaded)
         Assert.True(AppFlags.IsNewRecord)
+        Assert.Equal(11L, RecordStore.Defaults.QuotationNo)
 
         quotation.Visible = False
         MainWindowSession.Click(list.ButtonItem1)
@@ -144,6 +145,19 @@ Public Class QuotationTests
         MainWindowSession.KeyDown(dialog, Keys.Escape)
         Assert.False(dialog.Visible)
         Assert.Empty(_session.Messages.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub TheSalesOrderSwitchOpensTheOrderDates()
+        Dim dialog As New frmQuotationToInvoice()
+        dialog.Show()
+        Assert.False(dialog.grpOrderInfo.Enabled)
+
+        For Each needed As Boolean In {True, False}
+            GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dialog.chkAircraftOrder, New Object() {EventArgs.Empty})
+            Assert.Equal(needed, dialog.chkAircraftOrder.Checked)
+            Assert.Equal(needed, dialog.grpOrderInfo.Enabled)
+        Next
     End Sub
 
     <Fact>
