@@ -27,7 +27,8 @@ Partial Public Class frmInvoiceDetail
                 Exit Sub
         End If
 #End Region
-        
+        ReportContext.ActiveDocument.Current = Me
+
         ' A zero or negative copy setting is raised to 1.
         If giReceiptInvoiceCopies < 1 Then giReceiptInvoiceCopies = 1
         If giReceiptMultiCopy = giReceiptMultiCopyYes Then

@@ -58,28 +58,57 @@ Partial Public Class frmInvoiceDetail
     Private ReadOnly hlpDocument As String = String.Empty
 
     ''' <summary>
-    ''' The receipt of the invoice: its number, whether it was paid online ("Y"), and whether the
-    ''' user may print a proforma or a receipt. Nothing sets them until the program does, so the
-    ''' receipt print leaves at its first check.
+    ''' The receipt of the invoice: its number (the invoice number box) and whether it was paid
+    ''' online ("Y").
     ''' </summary>
-    Private mstrReceiptNo As String
+    Private ReadOnly Property mstrReceiptNo As String
+        Get
+            Return _invoiceIdTextBox.Text
+        End Get
+    End Property
     Private IsPaidOnline As String
-    Private mblnIsProformaPrintAllowed As Boolean
-    Private mblnIsReceiptPrintAllowed As Boolean
 
     ''' <summary>
-    ''' The first two characters of the program's receipt numbers, and the message shown when the
-    ''' user may not print a receipt. The program's files hold no value for them, so each is empty.
+    ''' Whether the signed-in user may print a proforma or a receipt: the user's right to view and
+    ''' print this window's documents.
     ''' </summary>
-    Private ReadOnly gstrRcModifier As String = String.Empty
+    Private ReadOnly Property mblnIsProformaPrintAllowed As Boolean
+        Get
+            Return SecurityActionAllowed(Name, VIEW_METHOD)
+        End Get
+    End Property
+    Private ReadOnly Property mblnIsReceiptPrintAllowed As Boolean
+        Get
+            Return SecurityActionAllowed(Name, VIEW_METHOD)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The first two characters of the program's receipt numbers: those of the number that the
+    ''' settings give a new invoice.
+    ''' </summary>
+    Private ReadOnly Property gstrRcModifier As String
+        Get
+            Return Strings.Left(CStr(RecordStore.Product.NextInvoiceNo), 2)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The message shown when the user may not print a receipt. The program's files hold no value
+    ''' for it, so it is empty.
+    ''' </summary>
     Private ReadOnly gstrNoRights As String = String.Empty
 
     ''' <summary>
     ''' How many copies of a receipt print, and whether the receipt layouts print several copies on
-    ''' one page (giReceiptMultiCopyYes).
+    ''' one page (giReceiptMultiCopyYes), as the receipt settings give it.
     ''' </summary>
     Private giReceiptInvoiceCopies As Integer
-    Private giReceiptMultiCopy As Byte
+    Private ReadOnly Property giReceiptMultiCopy As Byte
+        Get
+            Return RecordStore.Product.ReceiptMultiCopy
+        End Get
+    End Property
     Private Const giReceiptMultiCopyYes As Byte = ClsEnum.Yes
 
     ''' <summary>

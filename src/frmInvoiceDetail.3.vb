@@ -19,6 +19,7 @@ Partial Class frmInvoiceDetail
         tmrSearch.Enabled = False
 
         Call LoadPrintOptions()
+        Call ConfigureComboBoxes()
         Call LayoutPrimaryComboBox()
         Call LayoutSecondaryComboBox()
 
@@ -46,6 +47,7 @@ Partial Class frmInvoiceDetail
                         ' CStr, and CLng then throws InvalidCastException.
                         _invoiceId = CLng(CStr(.dgv.GetRowCellValue(.dgv.FocusedRowHandle, .dgv.Columns(0))))
                     End With
+                    Call RecordToScreen()
                     Me.Refresh()
                     btnNew.Enabled = True
                     btnNew.Visible = True
@@ -54,6 +56,7 @@ Partial Class frmInvoiceDetail
                 With My.Forms.frmInvoiceMain
                     _invoiceId = CLng(CStr(.dgv.GetRowCellValue(.dgv.FocusedRowHandle, .dgv.Columns(0))))
                 End With
+                Call RecordToScreen()
                 Me.Refresh()
                 btnNew.Enabled = True
                 btnNew.Visible = True
@@ -63,6 +66,7 @@ Partial Class frmInvoiceDetail
             With My.Forms.frmQuotationToInvoice
                 _invoiceId = CLng(CStr(.GridView9.GetRowCellValue(.GridView9.FocusedRowHandle, .GridView9.Columns(0))))
             End With
+            Call RecordToScreen()
             btnNew.Enabled = False
             btnNew.Visible = False
             Me.Activate()
@@ -75,6 +79,7 @@ Partial Class frmInvoiceDetail
             With My.Forms.frmCashToInvoice
                 _invoiceId = CLng(CStr(.SplitsView.GetRowCellValue(.SplitsView.FocusedRowHandle, .SplitsView.Columns(0))))
             End With
+            Call RecordToScreen()
             btnNew.Enabled = False
             btnNew.Visible = False
             Me.Refresh()

@@ -92,6 +92,10 @@ Partial Public Class frmInvoiceDetail
         With _viewerOne
             .TableOfContents.Visible = ConstantTable.ReadInt32(64484) <> 0
         End With
+
+        ' The receipt forms whose margins the margin window previews, in the order it reads the
+        ' choice: 0 the five-layer form, 1 the six-layer form.
+        _printFormatComboBox.Items.AddRange(New Object() {GetType(arReceiptForm5Layer).Name, GetType(arReceiptForm6Layer).Name})
     End Sub
 
     Private Sub OnReportButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)

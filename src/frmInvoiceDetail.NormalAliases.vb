@@ -334,7 +334,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property chkCancelled As System.Windows.Forms.CheckBox
         Get
-            Return CancelledCheckBox
+            Return chkVoid
         End Get
     End Property
 

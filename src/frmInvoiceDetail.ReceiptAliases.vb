@@ -581,7 +581,7 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
-    Friend ReadOnly Property txtAmountDue As System.Windows.Forms.TextBox
+    Friend ReadOnly Property txtAmountDue As System.Windows.Forms.ComboBox
         Get
             Return txtRemainPayment
         End Get
@@ -593,7 +593,7 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
-    Friend ReadOnly Property txtBalance As System.Windows.Forms.TextBox
+    Friend ReadOnly Property txtBalance As System.Windows.Forms.ComboBox
         Get
             Return txtRemainPayment
         End Get
@@ -659,7 +659,7 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
-    Friend ReadOnly Property txtCurrentDue As System.Windows.Forms.TextBox
+    Friend ReadOnly Property txtCurrentDue As System.Windows.Forms.ComboBox
         Get
             Return txtRemainPayment
         End Get

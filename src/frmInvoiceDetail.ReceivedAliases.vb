@@ -13,13 +13,13 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property chkSalesTax As System.Windows.Forms.CheckBox
         Get
-            Return ApplyTaxCheckBox
+            Return chkTaxInvoice
         End Get
     End Property
 
-    Friend ReadOnly Property lblInvoiceTotal As System.Windows.Forms.Label
+    Friend ReadOnly Property lblInvoiceTotal As System.Windows.Forms.TextBox
         Get
-            Return TotalAmountLabel
+            Return _grandTotalTextBox
         End Get
     End Property
 
@@ -43,13 +43,13 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property txtMemo As System.Windows.Forms.TextBox
         Get
-            Return NotesTextBox
+            Return _remarkTextBox
         End Get
     End Property
 
     Friend ReadOnly Property txtNet As System.Windows.Forms.ComboBox
         Get
-            Return PaymentTermsComboBox
+            Return cbPayTerm
         End Get
     End Property
 

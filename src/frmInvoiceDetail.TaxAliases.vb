@@ -18,7 +18,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property cboCustomer As System.Windows.Forms.ComboBox
         Get
-            Return CustomerComboBox
+            Return cbCustomers
         End Get
     End Property
 
@@ -156,7 +156,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property ChkMontoIva As System.Windows.Forms.RadioButton
         Get
-            Return AmountRadioButton
+            Return rbVatValue
         End Get
     End Property
 
@@ -342,7 +342,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property chkVat As System.Windows.Forms.CheckBox
         Get
-            Return TaxableCheckBox
+            Return chkTaxInvoice
         End Get
     End Property
 
@@ -354,13 +354,13 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property cmbClients As System.Windows.Forms.ComboBox
         Get
-            Return CustomerComboBox
+            Return cbCustomers
         End Get
     End Property
 
     Friend ReadOnly Property cmbCurrency As System.Windows.Forms.ComboBox
         Get
-            Return CurrencyComboBox
+            Return cbCurrency
         End Get
     End Property
 
@@ -378,7 +378,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property CurrencyCode As System.Windows.Forms.ComboBox
         Get
-            Return CurrencyComboBox
+            Return cbCurrency
         End Get
     End Property
 
@@ -522,7 +522,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property optTaxAmount As System.Windows.Forms.RadioButton
         Get
-            Return AmountRadioButton
+            Return rbVatValue
         End Get
     End Property
 
@@ -540,7 +540,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property rbTaxValue As System.Windows.Forms.RadioButton
         Get
-            Return AmountRadioButton
+            Return rbVatValue
         End Get
     End Property
 
@@ -684,7 +684,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property txtCurrencyDesc As System.Windows.Forms.ComboBox
         Get
-            Return CurrencyComboBox
+            Return cbCurrency
         End Get
     End Property
 
@@ -738,7 +738,7 @@ Partial Public Class frmInvoiceDetail
 
     Friend ReadOnly Property TxtDescription As System.Windows.Forms.TextBox
         Get
-            Return DescriptionTextBox
+            Return txtConcept
         End Get
     End Property
 

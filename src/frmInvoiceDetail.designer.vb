@@ -122,7 +122,7 @@ Partial Class frmInvoiceDetail
     Friend WithEvents txtPhoneNo As System.Windows.Forms.TextBox
     Friend WithEvents txtPrice As System.Windows.Forms.TextBox
     Friend WithEvents txtProductCode As System.Windows.Forms.TextBox
-    Friend WithEvents txtRemainPayment As System.Windows.Forms.TextBox
+    Friend WithEvents txtRemainPayment As System.Windows.Forms.ComboBox
     Friend WithEvents txtRoundOff As System.Windows.Forms.TextBox
     Friend WithEvents txtSecondAmount As System.Windows.Forms.TextBox
     Friend WithEvents txtSelection As System.Windows.Forms.TextBox
@@ -517,7 +517,8 @@ Partial Class frmInvoiceDetail
         Me.txtPhoneNo = New System.Windows.Forms.TextBox()
         Me.txtPrice = New System.Windows.Forms.TextBox()
         Me.txtProductCode = New System.Windows.Forms.TextBox()
-        Me.txtRemainPayment = New System.Windows.Forms.TextBox()
+        Me.txtRemainPayment = New System.Windows.Forms.ComboBox()
+        Me.NotesLabel = New System.Windows.Forms.Label()
         Me.txtRoundOff = New System.Windows.Forms.TextBox()
         Me.txtSecondAmount = New System.Windows.Forms.TextBox()
         Me.txtSelection = New System.Windows.Forms.TextBox()
@@ -1047,6 +1048,7 @@ Partial Class frmInvoiceDetail
         Me.LayoutPanel.Controls.Add(Me.txtPrice)
         Me.LayoutPanel.Controls.Add(Me.txtProductCode)
         Me.LayoutPanel.Controls.Add(Me.txtRemainPayment)
+        Me.LayoutPanel.Controls.Add(Me.NotesLabel)
         Me.LayoutPanel.Controls.Add(Me.txtRoundOff)
         Me.LayoutPanel.Controls.Add(Me.txtSecondAmount)
         Me.LayoutPanel.Controls.Add(Me.txtSelection)
@@ -2566,6 +2568,10 @@ Partial Class frmInvoiceDetail
         '
         Me.txtRemainPayment.Name = "txtRemainPayment"
         Me.txtRemainPayment.TabIndex = 234
+        '
+        'NotesLabel
+        '
+        Me.NotesLabel.Name = "NotesLabel"
         '
         'txtRoundOff
         '

@@ -58,7 +58,7 @@ Partial Public Class frmInvoiceMain
         End If
     End Sub
 
-    Private Sub SaveAndOpenExportedFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveAndOpenExportedFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemExportXLS.Click, itemExportHTML.Click
         Dim SaveFD As SaveFileDialog
 
         If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77884) Then

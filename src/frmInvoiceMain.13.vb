@@ -11,7 +11,7 @@ Partial Public Class frmInvoiceMain
     ''' <summary>
     ''' Adds per-group sums for amount, profit and purchase price with tax.
     ''' </summary>
-    Public Sub GroupProductSale()
+    Public Sub GroupProductSale() Handles btnReportSaleDate.Click
 
         GridView_Products.RefreshData()
         ' Cleared first so that calling this again does not stack duplicate group sums on the

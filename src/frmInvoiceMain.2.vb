@@ -9,8 +9,8 @@ Partial Public Class frmInvoiceMain
 #Region "Private Events --------------------------"
 
     ''' <summary>
-    ''' Rebuilds the invoice grid only when the shared update flag was already set on entry, then
-    ''' resets the shared state from the constant table.
+    ''' Rebuilds the invoice grid from the changed batch when the shared update flag was already set
+    ''' on entry, else loads the list; then resets the shared state from the constant table.
     ''' </summary>
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If DatabaseModule.IsUpdating Then
@@ -19,6 +19,8 @@ Partial Public Class frmInvoiceMain
             GridBinder.Attach(InvoiceGrid, BuildInvoiceTable2(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
             Call InitializeInvoiceGrid()
             SlotHolder023.Attach(Me)
+        Else
+            Call LoadInvoiceGrid()
         End If
         DatabaseModule.LongValue = ConstantTable.ReadInt32(74928)
         ServiceChargeHolder.Attach(Me, ConstantTable.ReadInt32(74932) <> 0)

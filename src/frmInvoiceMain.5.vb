@@ -16,7 +16,7 @@ Partial Public Class frmInvoiceMain
                 DatabaseModule.SqlText = DatabaseModule.SqlText & " and batchtype=" & CStr(RecordStore.Defaults.BatchType) & " and parentid='" & CStr(parentID) & "' "
             End If
         Else
-            DatabaseModule.SqlText = DatabaseModule.SqlText & " and batchtype=" & CStr(RecordStore.Defaults.BatchType) & "' "
+            DatabaseModule.SqlText = DatabaseModule.SqlText & " and batchtype=" & CStr(RecordStore.Defaults.BatchType) & " "
         End If
 
         _invoiceTable = New DataTable()

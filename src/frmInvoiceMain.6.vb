@@ -63,7 +63,7 @@ Partial Class frmInvoiceMain
         Return _invoiceTable
     End Function
 
-    Sub GroupAllData()
+    Sub GroupAllData() Handles btnItemShowAll.Click
         ' Clearing first keeps repeated calls from stacking duplicate group summaries.
         GridView21.ClearGrouping()
         GridView21.GroupSummary.Clear()

@@ -9,7 +9,7 @@ Partial Public Class frmInvoiceMain
     ''' Product layout: refreshes the grid, then gives three total columns a column summary and a
     ''' group summary on the same field.
     ''' </summary>
-    Public Sub GroupAllDataProduct()
+    Public Sub GroupAllDataProduct() Handles btnItemReportSale.Click
 
       Support.GridRefresher.Invoke(GrdView)
 
@@ -62,7 +62,7 @@ Partial Public Class frmInvoiceMain
     ''' <summary>
     ''' Tax layout: the same steps as GroupAllDataProduct, applied to four total columns.
     ''' </summary>
-    Public Sub GroupAllDataTax()
+    Public Sub GroupAllDataTax() Handles btnItemReportSaleTax.Click
 
       Support.GridRefresher.Invoke(GrdView)
 

@@ -69,6 +69,13 @@ Partial Class frmInvoiceMain
         Me.btnAccessCtrl = New DevComponents.DotNetBar.ButtonItem()
         Me.saveRMenu = New DevComponents.DotNetBar.ButtonItem()
         Me.btnExit = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnItemShowAll = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnItemReportSale = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnItemReportSaleTax = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnReportSaleDate = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemExport = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemExportHTML = New DevComponents.DotNetBar.ButtonItem()
         Me.pnlMain = New System.Windows.Forms.GroupBox()
         Me.pnlTop = New System.Windows.Forms.GroupBox()
         Me.btnFilter = New System.Windows.Forms.Button()
@@ -111,7 +118,7 @@ Partial Class frmInvoiceMain
         Me.tlbMain.Expanded = True
         Me.tlbMain.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.tlbMain.ForeColor = System.Drawing.Color.Black
-        Me.tlbMain.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnAdd, Me.btnEdit, Me.btnRemove, Me.btnClearForm, Me.btnRefresh, Me.btnPrint, Me.btnPreviousInv, Me.btnNextInv, Me.btnSearch, Me.btnSend, Me.btnCloud, Me.btnShowDesign, Me.btnExit})
+        Me.tlbMain.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnAdd, Me.btnEdit, Me.btnRemove, Me.btnClearForm, Me.btnRefresh, Me.btnPrint, Me.btnItemShowAll, Me.btnItemReportSale, Me.btnItemReportSaleTax, Me.btnReportSaleDate, Me.itemExport, Me.btnPreviousInv, Me.btnNextInv, Me.btnSearch, Me.btnSend, Me.btnCloud, Me.btnShowDesign, Me.btnExit})
         Me.tlbMain.LicenseKey = "YOUR-DOTNETBAR-LICENSE-KEY"
         Me.tlbMain.Location = New System.Drawing.Point(0, 0)
         Me.tlbMain.Name = "tlbMain"
@@ -187,6 +194,44 @@ Partial Class frmInvoiceMain
         Me.btnPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.Text = "   Print"
+        '
+        'btnItemShowAll
+        '
+        Me.btnItemShowAll.BeginGroup = True
+        Me.btnItemShowAll.Name = "btnItemShowAll"
+        Me.btnItemShowAll.Text = "Group All"
+        '
+        'btnItemReportSale
+        '
+        Me.btnItemReportSale.Name = "btnItemReportSale"
+        Me.btnItemReportSale.Text = "Sale Report"
+        '
+        'btnItemReportSaleTax
+        '
+        Me.btnItemReportSaleTax.Name = "btnItemReportSaleTax"
+        Me.btnItemReportSaleTax.Text = "Sale Tax Report"
+        '
+        'btnReportSaleDate
+        '
+        Me.btnReportSaleDate.Name = "btnReportSaleDate"
+        Me.btnReportSaleDate.Text = "Product Sale"
+        '
+        'itemExport
+        '
+        Me.itemExport.AutoExpandOnClick = True
+        Me.itemExport.Name = "itemExport"
+        Me.itemExport.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemExportXLS, Me.itemExportHTML})
+        Me.itemExport.Text = "Export"
+        '
+        'itemExportXLS
+        '
+        Me.itemExportXLS.Name = "itemExportXLS"
+        Me.itemExportXLS.Text = "Excel"
+        '
+        'itemExportHTML
+        '
+        Me.itemExportHTML.Name = "itemExportHTML"
+        Me.itemExportHTML.Text = "HTML"
         '
         'btnPreviousInv
         '

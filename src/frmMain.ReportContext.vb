@@ -24,10 +24,14 @@ Partial Friend NotInheritable Class ReportContext
         End Property
 
         ''' <summary>
-        ''' The window of the signed-in user's session while one is open, Nothing otherwise; the main
-        ''' window unloads it when it closes. Its callers reach the session's members late-bound.
+        ''' The window of the signed-in user's session: the sign-in window that the main window
+        ''' shows, and unloads when it closes. Its callers reach the session's members late-bound.
         ''' </summary>
-        Friend Property currentUser As Object
+        Friend ReadOnly Property currentUser As Object
+            Get
+                Return Global.BelriRia.My.MyProject.Forms.frmLogin
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

@@ -238,6 +238,12 @@ Namespace Global.Support
             ''' prefix before its phone and fax, the preposition before the city, the English address,
             ''' phones and country, the certified e-mail, a second note and the two notification lines.
             ''' </summary>
+            ''' <summary>
+            ''' The receipt print settings that the invoice window's print reads: the paper size, the
+            ''' copy layout when several copies print on one page (ReceiptMultiCopy Yes) and when not.
+            ''' </summary>
+            Public PrintSize, DefaultPrtCopies, DefaultRcPrtCopies As Integer
+            Public ReceiptMultiCopy As Byte
             Public PhonePrefix, CityPreposition, PhoneEnglish, FaxEnglish, AddressEnglish, CityEnglish, CityPrepositionEnglish, CountryEnglish, CertifiedEmail, Notes2, NotificationLine1, NotificationLine2 As String
         End Structure
     End Module

@@ -10,18 +10,27 @@ Friend NotInheritable Class ReportContext
 
     Partial Friend NotInheritable Class OpenWindows
         ''' <summary>
-        ''' The dialog window that a window opens next (Instance) and the document that a report reads
-        ''' (Current): each is Nothing until the program sets one.
+        ''' The dialog window that a window opens next (Instance), Nothing until the program sets
+        ''' one, and the document that a report reads (Current): the invoice window sets itself
+        ''' before it prints a receipt.
         ''' </summary>
         Friend Property Instance As Form
         Friend Property Current As Object
 
         ''' <summary>
-        ''' The receipt settings, the receipt rows and the receipt and settings windows that the cash
-        ''' receipts read. None of them is part of this source: each is Nothing until the program
-        ''' sets one.
+        ''' The receipt settings: the program's settings record, as DatabaseModule.LoadSettings
+        ''' fills it.
         ''' </summary>
-        Friend Property Settings As Object
+        Friend ReadOnly Property Settings As Object
+            Get
+                Return RecordStore.Product
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The receipt rows and the receipt and settings windows that the cash receipts read. None
+        ''' of them is part of this source: each is Nothing until the program sets one.
+        ''' </summary>
         Friend Property ReceiptData As Object
         Friend Property frmConfiguracion As Object
         Friend Property frmRecibo As Object
