@@ -94,6 +94,8 @@ Partial Public Class frmInvoiceDetail
         Holder043.Execute(txtProductCode)
     End Sub
     Private Sub SpareButtonClick(sender As Object, e As EventArgs) Handles btnDelete.Click
+        ' The delete button takes the current line off, as the delete key does.
+        ApplyItemChange(StringTable2.GetString(9452))
     End Sub
     Private Sub ClearFormClick(sender As Object, e As EventArgs) Handles btnNew.Click
         StringDateHelpers.ClearInputLanguages()

@@ -139,17 +139,26 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub HandleEmployeeLookup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _employeeButton.Click
-        ' After the dialog, any non-blank name in DatabaseModule.UserName is loaded as an invoice.
+        ' After the dialog, any non-blank name in DatabaseModule.UserName goes on the invoice.
         ' Clearing it first stops an earlier value from counting as a new choice.
         DatabaseModule.UserName = ""
         AppFlags.IsSelectionMode = True
         Dim frm As New frmEmployee
         Dim result As DialogResult = frm.ShowDialog()
         If Len(DatabaseModule.UserName) > 0 Or Trim(DatabaseModule.UserName) <> "" Then
-            LoadInvoiceDetail(DatabaseModule.UserName)
+            LoadInvoice(DatabaseModule.UserName)
         End If
         ' The name is cleared again so later readers find nothing left over from this lookup.
         DatabaseModule.UserName = ""
+    End Sub
+
+    ''' <summary>
+    ''' Puts the employee chosen in the employee lookup on the invoice, as the saved invoice's
+    ''' employee is shown: the name in the employee box and kept as its tag.
+    ''' </summary>
+    Private Sub LoadInvoice(ByVal employeeName As String)
+        _employeeNameTextBox.Text = employeeName
+        _employeeNameTextBox.Tag = _employeeNameTextBox.Text
     End Sub
 
 

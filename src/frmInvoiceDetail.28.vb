@@ -11,8 +11,11 @@ Partial Public Class frmInvoiceDetail
     End Function
 
     ''' <summary>
-    ''' Adds up the grid's line values into the net total, then works out the tax at the rate in
-    ''' the tax rate box and the grand total (net less discount plus tax).
+    ''' Adds up the grid's line values into the net total, takes off the discount (a percent of the
+    ''' net when the percent choice is set, shown in the discount box; else the amount typed there)
+    ''' and the special discount, works out the tax at the rate in the tax rate box (taken out of
+    ''' the amount when VAT is included, added to it otherwise) and adds the round-off to the grand
+    ''' total.
     ''' </summary>
     Private Sub RecalculateTotals()
         Dim net As Double = 0
@@ -21,11 +24,13 @@ Partial Public Class frmInvoiceDetail
             Dim cell As Object = row.Cells(col_GrossValue.Index).Value
             If cell IsNot Nothing AndAlso IsNumeric(cell) Then net += CDbl(cell)
         Next
-        Dim discount As Double = Val(_discountTextBox.Text)
-        Dim tax As Double = (net - discount) * Val(_vatRateTextBox.Text) / 100
+        If _discountPercentRadio.Checked Then _discountTextBox.Text = Format(net * Val(_discountPercentTextBox.Text) / 100, "0.00")
+        Dim taxable As Double = net - Val(_discountTextBox.Text) - Val(_specialDiscountTextBox.Text)
+        Dim rate As Double = Val(_vatRateTextBox.Text)
+        Dim tax As Double = If(_vatIncludeCheckBox.Checked, taxable * rate / (100 + rate), taxable * rate / 100)
         _netTotalTextBox.Text = Format(net, "0.00")
         _vatTextBox.Text = Format(tax, "0.00")
-        _grandTotalTextBox.Text = Format(net - discount + tax, "0.00")
+        _grandTotalTextBox.Text = Format(taxable + If(_vatIncludeCheckBox.Checked, 0, tax) + Val(txtRoundOff.Text), "0.00")
     End Sub
 
     ''' <summary>

@@ -73,6 +73,54 @@ Public Class InvoiceTests
     End Sub
 
     <Theory>
+    <InlineData(False, False, "90.00", "10.00", "90.50")>
+    <InlineData(True, False, "90.00", "10.00", "90.50")>
+    <InlineData(False, True, "90.00", "8.89", "80.50")>
+    Public Sub TheTotalsFollowTheDiscountKindTheSpecialDiscountTheRoundOffAndVatIncluded(percent As Boolean, vatIncluded As Boolean, net As String, vat As String, grand As String)
+        ' A 10% discount of the net 90, or the amount 9 typed; a special discount of 1; tax at 12.5%
+        ' on the 80 left, added to it or, with VAT included, taken out of it; a round-off of 0.5.
+        Dim line As DataGridViewRow = AddLine("col_Qty", "3", "col_UnitPrice", "30", "col_BillAmount", "3",
+                                              "col_PrevAB", "0", "col_PrevRB", "0", "col_TaxPercent", "0")
+        _invoice._discountPercentRadio.Checked = percent
+        _invoice._discountPercentTextBox.Text = "10"
+        _invoice._discountTextBox.Text = If(percent, "", "9")
+        _invoice._specialDiscountTextBox.Text = "1"
+        _invoice._vatRateTextBox.Text = "12.5"
+        _invoice._vatIncludeCheckBox.Checked = vatIncluded
+        _invoice.txtRoundOff.Text = "0.5"
+
+        EndEdit(line, "col_Qty")
+
+        Assert.Equal(net, _invoice._netTotalTextBox.Text)
+        Assert.Equal(If(percent, "9.00", "9"), _invoice._discountTextBox.Text)
+        Assert.Equal(vat, _invoice._vatTextBox.Text)
+        Assert.Equal(grand, _invoice._grandTotalTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheDeleteButtonTakesOffTheCurrentLine()
+        Dim grid As DataGridView = _invoice._dataGridView
+        For Each name As String In {"A", "B", "C"}
+            AddLine("Description", name)
+        Next
+        grid.CurrentCell = grid.Rows(1).Cells("Description")
+
+        _invoice.btnDelete.PerformClick()
+
+        Assert.Equal("AC", String.Join("", grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Description").Value))))
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingAPayMethodReadsTheRemainderChoiceWithoutAnError()
+        _invoice._payMethodComboBox.Items.AddRange(New Object() {"A", "B"})
+        _invoice.txtRemainPayment.Items.Add("0")
+
+        _invoice._payMethodComboBox.SelectedIndex = 1
+
+        Assert.IsType(Of ComboBox)(_invoice.txtRemainPayment)
+    End Sub
+
+    <Theory>
     <InlineData("col_GrossValue", "7.46", "10")>
     <InlineData("col_TariffValuePercent", "7.5", "10")>
     <InlineData("col_TariffValue", Nothing, "7.456")>
