@@ -15,7 +15,7 @@ Partial Class frmInvoiceDetail
                 ' The key event args are passed on in place of click args.
                 OnPrintInvoiceClick(sender, e)
             Case 5
-                HandleSaveClick(sender, e)
+                SaveInvoiceClick(sender, e)
             Case 7
                 Me.Close()
         End Select

@@ -103,7 +103,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandleFormDeactivated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Deactivate
     End Sub
 
-    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles _saveButton.Click
+    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)
         DatabaseModule.Caption = StringTable2.GetString(24949)
         ' The party list is reloaded only if the reader is still open after the confirm form.
         MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)

@@ -26,6 +26,7 @@ Public Class InvoiceTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _invoice.Dispose()
+        ReportContext.ActiveDocument.ConfirmPrompt = Nothing
         ' Load reads the invoice list's focused row through its default instance.
         Global.BelriRia.My.MyProject.Forms.frmInvoiceMain = Nothing
         RemoveHandler Application.ThreadException, _onError
@@ -138,6 +139,33 @@ Public Class InvoiceTests
         Assert.Equal(taxable, If(line.Cells("col_TaxableAmt").Value Is Nothing, Nothing, CDbl(line.Cells("col_TaxableAmt").Value).ToString()))
         Assert.Equal(grossAfter, CDbl(line.Cells("col_GrossValue").Value).ToString())
         Assert.Empty(_messages.Shown)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheHeaderAndLinesAndASecondSaveRewritesThem()
+        Dim db As New clsDataBase()
+        For Each table As String In {"CREATE TABLE Invoice (InvoiceID INTEGER PRIMARY KEY, InvoiceNo TEXT, InvoiceDate DATETIME, CustomerName TEXT, Address TEXT, NetTotal DOUBLE, Discount DOUBLE, VatRate DOUBLE, Vat DOUBLE, RoundOff DOUBLE, GrandTotal DOUBLE, Remarks TEXT, BatchType INTEGER, ParentID INTEGER)",
+                                     "CREATE TABLE InvoiceDetail (InvoiceID INTEGER, SrNo INTEGER, ProductName TEXT, Description TEXT, Narration TEXT, MRP DOUBLE, Price DOUBLE, TaxCode TEXT, Qty DOUBLE, Pcs DOUBLE, DiscPer DOUBLE, TaxVal DOUBLE, TaxAmt DOUBLE, Amount DOUBLE, hsn TEXT, IsFreeItem BIT)"}
+            db.DoSQL(table)
+        Next
+        ' The saved message that follows the save, answered as the user would.
+        ReportContext.ActiveDocument.ConfirmPrompt = New Form()
+        _invoice._invoiceIdTextBox.Text = "2601"
+        _invoice._customerNameTextBox.Text = "O'Neil"
+        _invoice._grandTotalTextBox.Text = "12.5"
+        AddLine("ProductName", "Pen", "Price", "2")
+        AddLine("ProductName", "Ink", "Price", "1")
+
+        Using answers As New ModalAnswers(False)
+            _invoice._saveButton.PerformClick()
+            _invoice._dataGridView.Rows.RemoveAt(0)
+            _invoice._customerNameTextBox.Text = "Neil"
+            _invoice._saveButton.PerformClick()
+            Assert.Equal(2, answers.Shown.Count)
+        End Using
+
+        Assert.Equal("1|2601|Neil|12.5", CStr(db.ExecuteScalarSQL("SELECT group_concat(InvoiceID || '|' || InvoiceNo || '|' || CustomerName || '|' || GrandTotal, ';') FROM Invoice")))
+        Assert.Equal("1|Ink|1.0", CStr(db.ExecuteScalarSQL("SELECT group_concat(InvoiceID || '|' || ProductName || '|' || Price, ';') FROM InvoiceDetail")))
     End Sub
 
     <Fact>
