@@ -928,4 +928,105 @@ Partial Public Class frmInvoiceDetail
             Return chkUseListedAmount
         End Get
     End Property
+
+    ''' <summary>
+    ''' The invoice as the document printed (ReportContext Current) under the names the receipts read
+    ''' it by: its lines, which bound the receipts' detail rows, its paper size, title, company,
+    ''' customer, header text and paid state. Public, as the receipts reach them late-bound.
+    ''' </summary>
+    Public ReadOnly Property RowsPerPage As System.Windows.Forms.DataGridView
+        Get
+            Return _dataGridView
+        End Get
+    End Property
+
+    Public ReadOnly Property PageCount As System.Windows.Forms.DataGridView
+        Get
+            Return _dataGridView
+        End Get
+    End Property
+
+    Public ReadOnly Property Value As System.Windows.Forms.DataGridView
+        Get
+            Return _dataGridView
+        End Get
+    End Property
+
+    Public ReadOnly Property SourceIndex As System.Windows.Forms.DataGridView
+        Get
+            Return _dataGridView
+        End Get
+    End Property
+
+    Public ReadOnly Property RowLimit As System.Windows.Forms.DataGridView
+        Get
+            Return _dataGridView
+        End Get
+    End Property
+
+    Public ReadOnly Property PaperSize As System.Windows.Forms.ComboBox
+        Get
+            Return _paperSizeComboBox
+        End Get
+    End Property
+
+    Public ReadOnly Property PaperFormat As System.Windows.Forms.ComboBox
+        Get
+            Return _paperSizeComboBox
+        End Get
+    End Property
+
+    Public ReadOnly Property PageFormat As System.Windows.Forms.ComboBox
+        Get
+            Return _paperSizeComboBox
+        End Get
+    End Property
+
+    Public ReadOnly Property PaperOption As System.Windows.Forms.ComboBox
+        Get
+            Return _paperSizeComboBox
+        End Get
+    End Property
+
+    Public ReadOnly Property Caption As System.Windows.Forms.Label
+        Get
+            Return lblDocumentTitle
+        End Get
+    End Property
+
+    Public ReadOnly Property CaptionValue As System.Windows.Forms.Label
+        Get
+            Return lblDocumentTitle
+        End Get
+    End Property
+
+    Public ReadOnly Property CompanyName As System.Windows.Forms.TextBox
+        Get
+            Return txtCompanyName
+        End Get
+    End Property
+
+    Public ReadOnly Property CustomerName As System.Windows.Forms.TextBox
+        Get
+            Return _customerNameTextBox
+        End Get
+    End Property
+
+    Public ReadOnly Property ReceiptText As System.Windows.Forms.TextBox
+        Get
+            Return _headerBillOneTextBox
+        End Get
+    End Property
+
+    Public ReadOnly Property TxtNature As System.Windows.Forms.TextBox
+        Get
+            Return txtConcept
+        End Get
+    End Property
+
+    Public ReadOnly Property ChkPaid As System.Windows.Forms.CheckBox
+        Get
+            Return _paidStatusCheckBox
+        End Get
+    End Property
 End Class

@@ -58,7 +58,7 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
-    Friend ReadOnly Property cboPaymentType As System.Windows.Forms.ComboBox
+    Public ReadOnly Property cboPaymentType As System.Windows.Forms.ComboBox
         Get
             Return _paymentTypeComboBox
         End Get
@@ -82,7 +82,7 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
-    Friend ReadOnly Property CboType As System.Windows.Forms.ComboBox
+    Public ReadOnly Property CboType As System.Windows.Forms.ComboBox
         Get
             Return cmbInvoiceType
         End Get
@@ -928,7 +928,7 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
-    Friend ReadOnly Property TxtPaidAmount As System.Windows.Forms.TextBox
+    Public ReadOnly Property TxtPaidAmount As System.Windows.Forms.TextBox
         Get
             Return txtAmountPaid
         End Get
@@ -1006,7 +1006,7 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
-    Friend ReadOnly Property txtReference As System.Windows.Forms.TextBox
+    Public ReadOnly Property txtReference As System.Windows.Forms.TextBox
         Get
             Return _referenceDocTextBox
         End Get

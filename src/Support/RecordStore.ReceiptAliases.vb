@@ -239,6 +239,116 @@ Namespace Global.Support
         End Structure
 
         Partial Public Structure ProductRecord
+            ' The receipt settings under the other names that the receipts read them by: the item lines
+            ' a receipt page holds, the paper size, the copies of a tax receipt and the printer bin.
+            Public ReadOnly Property RowsPerPage As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property MaxRows As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property DetailsMaxRow As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property LineLimit As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property LinesPerPage As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property MaxLine As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property PageCount As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property Value As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property RecordLimit As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property intReceiptCounter As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property PaperType As Integer
+                Get
+                    Return PrintSize
+                End Get
+            End Property
+
+            Public ReadOnly Property rsTypePaper As Integer
+                Get
+                    Return PrintSize
+                End Get
+            End Property
+
+            Public ReadOnly Property ReportPrintSize As Integer
+                Get
+                    Return PrintSize
+                End Get
+            End Property
+
+            Public ReadOnly Property ReceiptPageSize As Integer
+                Get
+                    Return PrintSize
+                End Get
+            End Property
+
+            Public ReadOnly Property PaperSize As Integer
+                Get
+                    Return PrintSize
+                End Get
+            End Property
+
+            Public ReadOnly Property ReceiptTax As Short
+                Get
+                    Return ReceiptCopies
+                End Get
+            End Property
+
+            Public ReadOnly Property ReceiptTaxCopies As Short
+                Get
+                    Return ReceiptCopies
+                End Get
+            End Property
+
+            Public ReadOnly Property Bin As Integer
+                Get
+                    Return ReceiptBin
+                End Get
+            End Property
+
             ' The company's details under the other names that the A4 receipts read them by.
             Public ReadOnly Property AddressLine As String
                 Get

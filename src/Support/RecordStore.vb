@@ -244,6 +244,13 @@ Namespace Global.Support
             ''' </summary>
             Public PrintSize, DefaultPrtCopies, DefaultRcPrtCopies As Integer
             Public ReceiptMultiCopy As Byte
+            ''' <summary>
+            ''' How many item lines a receipt page holds, the copies of a tax receipt and the printer
+            ''' bin the receipts print from.
+            ''' </summary>
+            Public ReceiptRowsPerPage As Integer
+            Public ReceiptCopies As Short
+            Public ReceiptBin As Integer
             Public PhonePrefix, CityPreposition, PhoneEnglish, FaxEnglish, AddressEnglish, CityEnglish, CityPrepositionEnglish, CountryEnglish, CertifiedEmail, Notes2, NotificationLine1, NotificationLine2 As String
         End Structure
     End Module
