@@ -274,6 +274,44 @@ Public Class InvoiceListTests
         Assert.Same(invoice, OpenedWindows(Of frmInvoiceDetail)().Single())
     End Sub
 
+    Private Function OpenInvoiceList() As frmInvoiceMain
+        Dim list As frmInvoiceMain = Global.BelriRia.My.MyProject.Forms.frmInvoiceMain
+        list.MdiParent = _session.Main
+        list.Show()
+        Return list
+    End Function
+
+    <Fact>
+    Public Sub RefreshReadsTheInvoiceViewsOfTheBatch()
+        Dim db As New clsDataBase()
+        For Each view As String In {"vInvoiceList", "vInvoiceListByBatch"}
+            db.DoSQL("CREATE TABLE " & view & " (id INTEGER, batchtype INTEGER, parentid INTEGER)")
+        Next
+        Dim list As frmInvoiceMain = OpenInvoiceList()
+
+        MainWindowSession.Click(list.btnRefresh)
+
+        ' The query runs and counts the batch's invoices: none here. (The column setup that
+        ' follows reads hidden names.)
+        Assert.Equal("0", list.lblRecordCount.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheGroupItemsSumTheListsTotalsByGroup()
+        Dim list As frmInvoiceMain = OpenInvoiceList()
+        Dim rows As New DataTable()
+        For Each column As String In {"NETAMT", "TAXAMT", BaseProductsGridFieldNames.GroupEnabled, BaseProductsGridFieldNames.GroupProductProfit, BaseProductsGridFieldNames.GroupPriceWithVatBuy}
+            rows.Columns.Add(column, GetType(Double))
+        Next
+        list.DataGridsm.DataSource = rows
+
+        MainWindowSession.Click(list.btnItemShowAll)
+        Assert.Equal({"NETAMT", "TAXAMT"}, list.dgv.GroupSummary.Select(Function(item) item.FieldName))
+
+        MainWindowSession.Click(list.btnReportSaleDate)
+        Assert.Equal({BaseProductsGridFieldNames.GroupEnabled, BaseProductsGridFieldNames.GroupProductProfit, BaseProductsGridFieldNames.GroupPriceWithVatBuy}, list.dgv.GroupSummary.Select(Function(item) item.FieldName))
+    End Sub
+
     <Fact>
     Public Sub NewBillOpensTheBillWindowBesideTheListAndThenOnlyRaisesIt()
         Dim list As frmInvBillMain = OpenBillList()
