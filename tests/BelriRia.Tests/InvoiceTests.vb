@@ -169,6 +169,26 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub TheEmployeeChosenInTheLookupGoesOnTheInvoice()
+        ' The employee window, shown as the lookup, is answered with a choice and closed.
+        Dim choose As New Timer() With {.Interval = 50}
+        AddHandler choose.Tick, Sub()
+                                    For Each lookup As frmEmployee In Application.OpenForms.OfType(Of frmEmployee)().ToArray()
+                                        DatabaseModule.UserName = "Ann Lee"
+                                        lookup.Close()
+                                    Next
+                                End Sub
+        choose.Start()
+
+        _invoice._employeeButton.PerformClick()
+        choose.Dispose()
+        AppFlags.IsSelectionMode = False
+
+        Assert.Equal("Ann Lee", _invoice._employeeNameTextBox.Text)
+        Assert.Equal("", DatabaseModule.UserName)
+    End Sub
+
+    <Fact>
     Public Sub MoveButtonsShiftTheSelectedLine()
         Dim grid As DataGridView = _invoice._dataGridView
         For Each name As String In {"A", "B", "C"}
