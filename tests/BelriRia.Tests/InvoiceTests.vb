@@ -44,6 +44,14 @@ Public Class InvoiceTests
         Return row
     End Function
 
+    ''' <summary>Lines A, B and C; the function gives the grid's lines in order.</summary>
+    Private Function AddLinesABC() As Func(Of String)
+        For Each name As String In {"A", "B", "C"}
+            AddLine("Description", name)
+        Next
+        Return Function() String.Join("", _invoice._dataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Description").Value)))
+    End Function
+
     ''' <summary>The grid's CellEndEdit, as when the user leaves an edited cell.</summary>
     Private Sub EndEdit(ByVal row As DataGridViewRow, ByVal column As String)
         Dim e As New DataGridViewCellEventArgs(_invoice._dataGridView.Columns(column).Index, row.Index)
@@ -100,15 +108,12 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub TheDeleteButtonTakesOffTheCurrentLine()
-        Dim grid As DataGridView = _invoice._dataGridView
-        For Each name As String In {"A", "B", "C"}
-            AddLine("Description", name)
-        Next
-        grid.CurrentCell = grid.Rows(1).Cells("Description")
+        Dim order As Func(Of String) = AddLinesABC()
+        _invoice._dataGridView.CurrentCell = _invoice._dataGridView.Rows(1).Cells("Description")
 
         _invoice.btnDelete.PerformClick()
 
-        Assert.Equal("AC", String.Join("", grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Description").Value))))
+        Assert.Equal("AC", order())
     End Sub
 
     <Fact>
@@ -191,10 +196,7 @@ Public Class InvoiceTests
     <Fact>
     Public Sub MoveButtonsShiftTheSelectedLine()
         Dim grid As DataGridView = _invoice._dataGridView
-        For Each name As String In {"A", "B", "C"}
-            AddLine("Description", name)
-        Next
-        Dim order As Func(Of String) = Function() String.Join("", grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Description").Value)))
+        Dim order As Func(Of String) = AddLinesABC()
 
         grid.CurrentCell = grid.Rows(2).Cells("Description")
         _invoice._btnMoveUp.PerformClick()
@@ -273,18 +275,24 @@ Public Class InvoiceListTests
         Return Application.OpenForms.OfType(Of T)().ToArray()
     End Function
 
-    Private Function OpenBillList() As frmInvBillMain
-        Dim list As frmInvBillMain = Global.BelriRia.My.MyProject.Forms.frmInvBillMain
+    ''' <summary>The list window shown inside the main window, as the main window opens it.</summary>
+    Private Function OpenList(Of T As Form)(ByVal list As T) As T
         list.MdiParent = _session.Main
         list.Show()
         Return list
     End Function
 
+    Private Function OpenBillList() As frmInvBillMain
+        Return OpenList(Global.BelriRia.My.MyProject.Forms.frmInvBillMain)
+    End Function
+
+    Private Function OpenInvoiceList() As frmInvoiceMain
+        Return OpenList(Global.BelriRia.My.MyProject.Forms.frmInvoiceMain)
+    End Function
+
     <Fact>
     Public Sub NewInvoiceOpensTheInvoiceWindowInTheMainWindowOnce()
-        Dim list As frmInvoiceMain = Global.BelriRia.My.MyProject.Forms.frmInvoiceMain
-        list.MdiParent = _session.Main
-        list.Show()
+        Dim list As frmInvoiceMain = OpenInvoiceList()
 
         MainWindowSession.Click(list.btnClearForm)
         Dim invoice As frmInvoiceDetail = OpenedWindows(Of frmInvoiceDetail)().Single()
@@ -293,13 +301,6 @@ Public Class InvoiceListTests
         MainWindowSession.Click(list.btnClearForm)
         Assert.Same(invoice, OpenedWindows(Of frmInvoiceDetail)().Single())
     End Sub
-
-    Private Function OpenInvoiceList() As frmInvoiceMain
-        Dim list As frmInvoiceMain = Global.BelriRia.My.MyProject.Forms.frmInvoiceMain
-        list.MdiParent = _session.Main
-        list.Show()
-        Return list
-    End Function
 
     <Fact>
     Public Sub RefreshReadsTheInvoiceViewsOfTheBatch()
