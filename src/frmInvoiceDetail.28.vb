@@ -11,8 +11,11 @@ Partial Public Class frmInvoiceDetail
     End Function
 
     ''' <summary>
-    ''' Adds up the grid's line values into the net total, then works out the tax at the rate in
-    ''' the tax rate box and the grand total (net less discount plus tax).
+    ''' Adds up the grid's line values into the net total, takes off the discount (a percent of the
+    ''' net when the percent choice is set, shown in the discount box; else the amount typed there)
+    ''' and the special discount, works out the tax at the rate in the tax rate box (taken out of
+    ''' the amount when VAT is included, added to it otherwise) and adds the round-off to the grand
+    ''' total.
     ''' </summary>
     Private Sub RecalculateTotals()
         Dim net As Double = 0
@@ -21,11 +24,13 @@ Partial Public Class frmInvoiceDetail
             Dim cell As Object = row.Cells(col_GrossValue.Index).Value
             If cell IsNot Nothing AndAlso IsNumeric(cell) Then net += CDbl(cell)
         Next
-        Dim discount As Double = Val(_discountTextBox.Text)
-        Dim tax As Double = (net - discount) * Val(_vatRateTextBox.Text) / 100
+        If _discountPercentRadio.Checked Then _discountTextBox.Text = Format(net * Val(_discountPercentTextBox.Text) / 100, "0.00")
+        Dim taxable As Double = net - Val(_discountTextBox.Text) - Val(_specialDiscountTextBox.Text)
+        Dim rate As Double = Val(_vatRateTextBox.Text)
+        Dim tax As Double = If(_vatIncludeCheckBox.Checked, taxable * rate / (100 + rate), taxable * rate / 100)
         _netTotalTextBox.Text = Format(net, "0.00")
         _vatTextBox.Text = Format(tax, "0.00")
-        _grandTotalTextBox.Text = Format(net - discount + tax, "0.00")
+        _grandTotalTextBox.Text = Format(taxable + If(_vatIncludeCheckBox.Checked, 0, tax) + Val(txtRoundOff.Text), "0.00")
     End Sub
 
     ''' <summary>
@@ -58,28 +63,57 @@ Partial Public Class frmInvoiceDetail
     Private ReadOnly hlpDocument As String = String.Empty
 
     ''' <summary>
-    ''' The receipt of the invoice: its number, whether it was paid online ("Y"), and whether the
-    ''' user may print a proforma or a receipt. Nothing sets them until the program does, so the
-    ''' receipt print leaves at its first check.
+    ''' The receipt of the invoice: its number (the invoice number box) and whether it was paid
+    ''' online ("Y").
     ''' </summary>
-    Private mstrReceiptNo As String
+    Private ReadOnly Property mstrReceiptNo As String
+        Get
+            Return _invoiceIdTextBox.Text
+        End Get
+    End Property
     Private IsPaidOnline As String
-    Private mblnIsProformaPrintAllowed As Boolean
-    Private mblnIsReceiptPrintAllowed As Boolean
 
     ''' <summary>
-    ''' The first two characters of the program's receipt numbers, and the message shown when the
-    ''' user may not print a receipt. The program's files hold no value for them, so each is empty.
+    ''' Whether the signed-in user may print a proforma or a receipt: the user's right to view and
+    ''' print this window's documents.
     ''' </summary>
-    Private ReadOnly gstrRcModifier As String = String.Empty
+    Private ReadOnly Property mblnIsProformaPrintAllowed As Boolean
+        Get
+            Return SecurityActionAllowed(Name, VIEW_METHOD)
+        End Get
+    End Property
+    Private ReadOnly Property mblnIsReceiptPrintAllowed As Boolean
+        Get
+            Return SecurityActionAllowed(Name, VIEW_METHOD)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The first two characters of the program's receipt numbers: those of the number that the
+    ''' settings give a new invoice.
+    ''' </summary>
+    Private ReadOnly Property gstrRcModifier As String
+        Get
+            Return Strings.Left(CStr(RecordStore.Product.NextInvoiceNo), 2)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The message shown when the user may not print a receipt. The program's files hold no value
+    ''' for it, so it is empty.
+    ''' </summary>
     Private ReadOnly gstrNoRights As String = String.Empty
 
     ''' <summary>
     ''' How many copies of a receipt print, and whether the receipt layouts print several copies on
-    ''' one page (giReceiptMultiCopyYes).
+    ''' one page (giReceiptMultiCopyYes), as the receipt settings give it.
     ''' </summary>
     Private giReceiptInvoiceCopies As Integer
-    Private giReceiptMultiCopy As Byte
+    Private ReadOnly Property giReceiptMultiCopy As Byte
+        Get
+            Return RecordStore.Product.ReceiptMultiCopy
+        End Get
+    End Property
     Private Const giReceiptMultiCopyYes As Byte = ClsEnum.Yes
 
     ''' <summary>

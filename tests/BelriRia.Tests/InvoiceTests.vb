@@ -26,6 +26,7 @@ Public Class InvoiceTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _invoice.Dispose()
+        ReportContext.ActiveDocument.ConfirmPrompt = Nothing
         ' Load reads the invoice list's focused row through its default instance.
         Global.BelriRia.My.MyProject.Forms.frmInvoiceMain = Nothing
         RemoveHandler Application.ThreadException, _onError
@@ -41,6 +42,14 @@ Public Class InvoiceTests
             row.Cells(cells(i)).Value = cells(i + 1)
         Next
         Return row
+    End Function
+
+    ''' <summary>Lines A, B and C; the function gives the grid's lines in order.</summary>
+    Private Function AddLinesABC() As Func(Of String)
+        For Each name As String In {"A", "B", "C"}
+            AddLine("Description", name)
+        Next
+        Return Function() String.Join("", _invoice._dataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Description").Value)))
     End Function
 
     ''' <summary>The grid's CellEndEdit, as when the user leaves an edited cell.</summary>
@@ -73,6 +82,51 @@ Public Class InvoiceTests
     End Sub
 
     <Theory>
+    <InlineData(False, False, "90.00", "10.00", "90.50")>
+    <InlineData(True, False, "90.00", "10.00", "90.50")>
+    <InlineData(False, True, "90.00", "8.89", "80.50")>
+    Public Sub TheTotalsFollowTheDiscountKindTheSpecialDiscountTheRoundOffAndVatIncluded(percent As Boolean, vatIncluded As Boolean, net As String, vat As String, grand As String)
+        ' A 10% discount of the net 90, or the amount 9 typed; a special discount of 1; tax at 12.5%
+        ' on the 80 left, added to it or, with VAT included, taken out of it; a round-off of 0.5.
+        Dim line As DataGridViewRow = AddLine("col_Qty", "3", "col_UnitPrice", "30", "col_BillAmount", "3",
+                                              "col_PrevAB", "0", "col_PrevRB", "0", "col_TaxPercent", "0")
+        _invoice._discountPercentRadio.Checked = percent
+        _invoice._discountPercentTextBox.Text = "10"
+        _invoice._discountTextBox.Text = If(percent, "", "9")
+        _invoice._specialDiscountTextBox.Text = "1"
+        _invoice._vatRateTextBox.Text = "12.5"
+        _invoice._vatIncludeCheckBox.Checked = vatIncluded
+        _invoice.txtRoundOff.Text = "0.5"
+
+        EndEdit(line, "col_Qty")
+
+        Assert.Equal(net, _invoice._netTotalTextBox.Text)
+        Assert.Equal(If(percent, "9.00", "9"), _invoice._discountTextBox.Text)
+        Assert.Equal(vat, _invoice._vatTextBox.Text)
+        Assert.Equal(grand, _invoice._grandTotalTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheDeleteButtonTakesOffTheCurrentLine()
+        Dim order As Func(Of String) = AddLinesABC()
+        _invoice._dataGridView.CurrentCell = _invoice._dataGridView.Rows(1).Cells("Description")
+
+        _invoice.btnDelete.PerformClick()
+
+        Assert.Equal("AC", order())
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingAPayMethodReadsTheRemainderChoiceWithoutAnError()
+        _invoice._payMethodComboBox.Items.AddRange(New Object() {"A", "B"})
+        _invoice.txtRemainPayment.Items.Add("0")
+
+        _invoice._payMethodComboBox.SelectedIndex = 1
+
+        Assert.IsType(Of ComboBox)(_invoice.txtRemainPayment)
+    End Sub
+
+    <Theory>
     <InlineData("col_GrossValue", "7.46", "10")>
     <InlineData("col_TariffValuePercent", "7.5", "10")>
     <InlineData("col_TariffValue", Nothing, "7.456")>
@@ -93,12 +147,56 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub SaveWritesTheHeaderAndLinesAndASecondSaveRewritesThem()
+        Dim db As New clsDataBase()
+        For Each table As String In {"CREATE TABLE Invoice (InvoiceID INTEGER PRIMARY KEY, InvoiceNo TEXT, InvoiceDate DATETIME, CustomerName TEXT, Address TEXT, NetTotal DOUBLE, Discount DOUBLE, VatRate DOUBLE, Vat DOUBLE, RoundOff DOUBLE, GrandTotal DOUBLE, Remarks TEXT, BatchType INTEGER, ParentID INTEGER)",
+                                     "CREATE TABLE InvoiceDetail (InvoiceID INTEGER, SrNo INTEGER, ProductName TEXT, Description TEXT, Narration TEXT, MRP DOUBLE, Price DOUBLE, TaxCode TEXT, Qty DOUBLE, Pcs DOUBLE, DiscPer DOUBLE, TaxVal DOUBLE, TaxAmt DOUBLE, Amount DOUBLE, hsn TEXT, IsFreeItem BIT)"}
+            db.DoSQL(table)
+        Next
+        ' The saved message that follows the save, answered as the user would.
+        ReportContext.ActiveDocument.ConfirmPrompt = New Form()
+        _invoice._invoiceIdTextBox.Text = "2601"
+        _invoice._customerNameTextBox.Text = "O'Neil"
+        _invoice._grandTotalTextBox.Text = "12.5"
+        AddLine("ProductName", "Pen", "Price", "2")
+        AddLine("ProductName", "Ink", "Price", "1")
+
+        Using answers As New ModalAnswers(False)
+            _invoice._saveButton.PerformClick()
+            _invoice._dataGridView.Rows.RemoveAt(0)
+            _invoice._customerNameTextBox.Text = "Neil"
+            _invoice._saveButton.PerformClick()
+            Assert.Equal(2, answers.Shown.Count)
+        End Using
+
+        Assert.Equal("1|2601|Neil|12.5", CStr(db.ExecuteScalarSQL("SELECT group_concat(InvoiceID || '|' || InvoiceNo || '|' || CustomerName || '|' || GrandTotal, ';') FROM Invoice")))
+        Assert.Equal("1|Ink|1.0", CStr(db.ExecuteScalarSQL("SELECT group_concat(InvoiceID || '|' || ProductName || '|' || Price, ';') FROM InvoiceDetail")))
+    End Sub
+
+    <Fact>
+    Public Sub TheEmployeeChosenInTheLookupGoesOnTheInvoice()
+        ' The employee window, shown as the lookup, is answered with a choice and closed.
+        Dim choose As New Timer() With {.Interval = 50}
+        AddHandler choose.Tick, Sub()
+                                    For Each lookup As frmEmployee In Application.OpenForms.OfType(Of frmEmployee)().ToArray()
+                                        DatabaseModule.UserName = "Ann Lee"
+                                        lookup.Close()
+                                    Next
+                                End Sub
+        choose.Start()
+
+        _invoice._employeeButton.PerformClick()
+        choose.Dispose()
+        AppFlags.IsSelectionMode = False
+
+        Assert.Equal("Ann Lee", _invoice._employeeNameTextBox.Text)
+        Assert.Equal("", DatabaseModule.UserName)
+    End Sub
+
+    <Fact>
     Public Sub MoveButtonsShiftTheSelectedLine()
         Dim grid As DataGridView = _invoice._dataGridView
-        For Each name As String In {"A", "B", "C"}
-            AddLine("Description", name)
-        Next
-        Dim order As Func(Of String) = Function() String.Join("", grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Description").Value)))
+        Dim order As Func(Of String) = AddLinesABC()
 
         grid.CurrentCell = grid.Rows(2).Cells("Description")
         _invoice._btnMoveUp.PerformClick()
@@ -177,18 +275,24 @@ Public Class InvoiceListTests
         Return Application.OpenForms.OfType(Of T)().ToArray()
     End Function
 
-    Private Function OpenBillList() As frmInvBillMain
-        Dim list As frmInvBillMain = Global.BelriRia.My.MyProject.Forms.frmInvBillMain
+    ''' <summary>The list window shown inside the main window, as the main window opens it.</summary>
+    Private Function OpenList(Of T As Form)(ByVal list As T) As T
         list.MdiParent = _session.Main
         list.Show()
         Return list
     End Function
 
+    Private Function OpenBillList() As frmInvBillMain
+        Return OpenList(Global.BelriRia.My.MyProject.Forms.frmInvBillMain)
+    End Function
+
+    Private Function OpenInvoiceList() As frmInvoiceMain
+        Return OpenList(Global.BelriRia.My.MyProject.Forms.frmInvoiceMain)
+    End Function
+
     <Fact>
     Public Sub NewInvoiceOpensTheInvoiceWindowInTheMainWindowOnce()
-        Dim list As frmInvoiceMain = Global.BelriRia.My.MyProject.Forms.frmInvoiceMain
-        list.MdiParent = _session.Main
-        list.Show()
+        Dim list As frmInvoiceMain = OpenInvoiceList()
 
         MainWindowSession.Click(list.btnClearForm)
         Dim invoice As frmInvoiceDetail = OpenedWindows(Of frmInvoiceDetail)().Single()
@@ -196,6 +300,37 @@ Public Class InvoiceListTests
 
         MainWindowSession.Click(list.btnClearForm)
         Assert.Same(invoice, OpenedWindows(Of frmInvoiceDetail)().Single())
+    End Sub
+
+    <Fact>
+    Public Sub RefreshReadsTheInvoiceViewsOfTheBatch()
+        Dim db As New clsDataBase()
+        For Each view As String In {"vInvoiceList", "vInvoiceListByBatch"}
+            db.DoSQL("CREATE TABLE " & view & " (id INTEGER, batchtype INTEGER, parentid INTEGER)")
+        Next
+        Dim list As frmInvoiceMain = OpenInvoiceList()
+
+        MainWindowSession.Click(list.btnRefresh)
+
+        ' The query runs and counts the batch's invoices: none here. (The column setup that
+        ' follows reads hidden names.)
+        Assert.Equal("0", list.lblRecordCount.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheGroupItemsSumTheListsTotalsByGroup()
+        Dim list As frmInvoiceMain = OpenInvoiceList()
+        Dim rows As New DataTable()
+        For Each column As String In {"NETAMT", "TAXAMT", BaseProductsGridFieldNames.GroupEnabled, BaseProductsGridFieldNames.GroupProductProfit, BaseProductsGridFieldNames.GroupPriceWithVatBuy}
+            rows.Columns.Add(column, GetType(Double))
+        Next
+        list.DataGridsm.DataSource = rows
+
+        MainWindowSession.Click(list.btnItemShowAll)
+        Assert.Equal({"NETAMT", "TAXAMT"}, list.dgv.GroupSummary.Select(Function(item) item.FieldName))
+
+        MainWindowSession.Click(list.btnReportSaleDate)
+        Assert.Equal({BaseProductsGridFieldNames.GroupEnabled, BaseProductsGridFieldNames.GroupProductProfit, BaseProductsGridFieldNames.GroupPriceWithVatBuy}, list.dgv.GroupSummary.Select(Function(item) item.FieldName))
     End Sub
 
     <Fact>
