@@ -142,6 +142,7 @@ Partial Public Class frmBarcodeMain
                     ' The search window hands its pick back through DatabaseModule.UserName. That
                     ' is why the field is cleared just before opening it and again after the
                     ' retry, so a stale pick is never looked up twice.
+                    ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
                     Dim answer As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
                     condition = EmptyStringCheck.Execute(DatabaseModule.UserName) > ResourceReader.ReadInt32(5336) Or If(SlotHolder106.Execute(SelfHolder042.Execute(DatabaseModule.UserName), "", ResourceReader.ReadInt32(5340) <> 0) = ResourceReader.ReadInt32(5344), 1, 0) = ResourceReader.ReadInt32(5348)
                     If condition Then

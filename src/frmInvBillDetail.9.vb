@@ -89,6 +89,7 @@ Partial Public Class frmInvBillDetail
                 ' The flag is set before the picker opens and reset after it closes, whether or
                 ' not a code came back.
                 AppFlags.Flag = ResourceReader.ReadInt32(49588) <> 0
+                ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
                 Dim nResult As DialogResult = MeterHolder.Execute(ReportContext.ActiveDocument.Instance)
                 ' Or, not OrElse, so both checks on DatabaseModule.UserName always run. The picked
                 ' code is saved only when the combined result is true.
@@ -127,6 +128,7 @@ Partial Public Class frmInvBillDetail
                     ' was last stored.
                     DatabaseModule.DataSource = StringTable2.GetString(35925)
                     AppFlags.Flag = ResourceReader.ReadInt32(49672) <> 0
+                    ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
                     Dim nResult As DialogResult = MeterHolder.Execute(ReportContext.ActiveDocument.Instance)
                     lTest = EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(49676) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(49680) <> 0) = ResourceReader.ReadInt32(49684), 1, 0) = ResourceReader.ReadInt32(49688)
                     If lTest Then

@@ -1,7 +1,7 @@
 Partial Public Class frmSearchData
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SearchBox.KeyPress
         ' When either check on the search text matches, nothing below runs, so the key press
         ' is left as it is and no search starts.
         If Support.SlotHolder106.Invoke(Support.SelfHolder042.Invoke(Support.Holder045.Execute(SearchBox)), "", Support.ResourceReader.ReadInt32(129860) <> 0) = Support.ResourceReader.ReadInt32(129864) Or Support.EmptyStringCheck.Invoke(Support.SelfHolder042.Invoke(Support.Holder045.Execute(SearchBox))) = Support.ResourceReader.ReadInt32(129868) Then

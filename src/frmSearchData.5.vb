@@ -23,7 +23,7 @@ Partial Public Class frmSearchData
     ''' Hands the clicked row back to the calling screen through DatabaseModule, picking the columns
     ''' by DatabaseModule.Caption, then closes the window.
     ''' </summary>
-    Private Sub HandleGridCellClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub HandleGridCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellClick
         ' If the grid has no more rows than this threshold, nothing is returned and the window
         ' stays open.
         If DTG_VIEW.Rows.Count > ResourceReader.ReadInt32(130392) Then

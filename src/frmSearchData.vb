@@ -13,13 +13,13 @@ Partial Public Class frmSearchData
     Friend WithEvents RefreshItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents CloseItem As DevComponents.DotNetBar.ButtonItem
 
-    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Clears both shared references so they stop pointing at this closed form.
         FormVariableDeclaration.DestroyFormRefVariable(Me)
         FormVariableDeclaration.DestroySearchDataFormVariables(Me)
     End Sub
 
-    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 LoadSearchResults(False)
@@ -28,7 +28,7 @@ Partial Public Class frmSearchData
         End Select
     End Sub
 
-    Private Sub HandleLoad2(sender As Object, e As EventArgs)
+    Private Sub HandleLoad2(sender As Object, e As EventArgs) Handles Me.Load
         DataLabel.Font = New Font("SEARCH_FONT", 9.75F, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
         SearchBox.Text = ""
         ' The caption and size depend on the requested data kind. An unlisted value keeps the
