@@ -42,7 +42,7 @@ Partial Public Class frmInvoiceData
 
         ' The shared connection is reused and is opened only when closed.
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         ' Only the search query contains @Search, so the parameter is added only in that mode.
         If bIsOnOpen AndAlso lAutoFocusIDNumber = 0 Then
             ' The trailing % gives a prefix match: "INV1" matches "INV1023". An empty box gives

@@ -71,11 +71,11 @@ Partial Public Class frmInvoiceData
         Dim AmountGroupItem As DevExpress.XtraGrid.GridGroupSummaryItem = gvTransactions.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, StringTable2.GetString(17092))
     End Sub
 
-    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemClose.Click
         Me.Dispose()
     End Sub
 
-    Private Sub OnDetailButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDetailButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemSelect.Click
         Me.OnCheckInvoiceClick(sender, e)
     End Sub
 

@@ -8,7 +8,7 @@ Imports Support
 Partial Public Class frmInvoiceData
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub InitializeData(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub InitializeData(ByVal sender As Object, ByVal e As EventArgs) Handles itemDisplay.Click
         If AppFlags.IsQuietMode Then
             ' The SQL text is kept on the shared DatabaseModule, so it stays set after this method
             ' returns.
@@ -28,7 +28,7 @@ Partial Public Class frmInvoiceData
         OpenInvoiceDetail()
     End Sub
 
-    Private Sub SaveAndClose(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveAndClose(ByVal sender As Object, ByVal e As EventArgs) Handles ItemListAll.Click
         ' Columns are set up only after the new table is bound, the same order used wherever the
         ' grid is reloaded.
         GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56588) <> 0, ConstantTable.ReadInt32(56592)))
@@ -36,14 +36,14 @@ Partial Public Class frmInvoiceData
         Holder119.Invoke(Me)
     End Sub
 
-    Private Sub ForwardEvent(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ForwardEvent(ByVal sender As Object, ByVal e As EventArgs) Handles grid.DoubleClick
         If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdInvoices))) = ConstantTable.ReadInt32(56596) Then
         Else
             OnDetailButtonClick(ReportSourceResolver.Call(sender), e)
         End If
     End Sub
 
-    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtSearch.KeyPress
         ' Or, unlike OrElse, evaluates both checks on every key press.
         If SlotHolder106.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch)), "", ConstantTable.ReadInt32(56600) <> 0) = ConstantTable.ReadInt32(56604) Or EmptyStringCheck.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch))) = ConstantTable.ReadInt32(56608) Then
         Else
@@ -61,14 +61,14 @@ Partial Public Class frmInvoiceData
         End If
     End Sub
 
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles grid.KeyDown
         If PurchaseLedger.Invoke(e) = ConstantTable.ReadInt32(56664) Then
             OnDetailButtonClick(ReportSourceResolver.Call(sender), e)
             StockTracker2.Invoke(e, ConstantTable.ReadInt32(56668) <> 0)
         End If
     End Sub
 
-    Private Sub ConfigureGridView(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ConfigureGridView(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         GridRefresher.Invoke(gvInvoices)
         CostCenters.Invoke(QuantityRounder.Invoke(gvInvoices))
         GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56672) <> 0, ConstantTable.ReadInt32(56676)))
@@ -77,7 +77,7 @@ Partial Public Class frmInvoiceData
         ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56680) <> 0)
     End Sub
 
-    Private Sub BuildGroupSummaries(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BuildGroupSummaries(ByVal sender As Object, ByVal e As EventArgs) Handles btnReportSaleDate.Click
         Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         Dim countSummary, totalSummary As GridGroupSummaryItem
         If If(DatabaseModule.IsInitialized, 1, 0) = ConstantTable.ReadInt32(56684) Then

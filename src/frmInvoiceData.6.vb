@@ -10,7 +10,7 @@ Partial Public Class frmInvoiceData
     ''' lblStatus, then sets column and view display options. Exceptions raised inside the Try
     ''' go with their message to DebtRegister.Execute.
     ''' </summary>
-    Private Sub LoadInvoiceData(sender As System.Object, e As System.EventArgs)
+    Private Sub LoadInvoiceData(sender As System.Object, e As System.EventArgs) Handles btnSearchDate.Click
 
         Dim queryResult As Long
         Dim mainView As GridView

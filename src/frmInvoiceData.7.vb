@@ -53,7 +53,7 @@ Partial Public Class frmInvoiceData
 
         ' The shared connection is opened only in that state and is left open after the read.
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(57468) Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
 
         nbRows = ResourceReader.ReadInt32(57472)
@@ -96,7 +96,7 @@ Partial Public Class frmInvoiceData
 
 #Region "Buttons"
 
-    Private Sub OnExportClick(sender As System.Object, e As System.EventArgs)
+    Private Sub OnExportClick(sender As System.Object, e As System.EventArgs) Handles btnReportPaidStatus.Click
 
         ' The period dialog is modal, so the load below uses the period held in DatabaseModule
         ' once the dialog closes.
@@ -114,7 +114,7 @@ Partial Public Class frmInvoiceData
 
     End Sub
 
-    Private Sub OnSaveFileClick(sender As System.Object, e As System.EventArgs)
+    Private Sub OnSaveFileClick(sender As System.Object, e As System.EventArgs) Handles itemExportXLS.Click
 
         Dim loSFD As SaveFileDialog
 

@@ -6,7 +6,7 @@ Partial Public Class frmInvoiceData
     Inherits DevExpress.XtraEditors.XtraForm
 
     '//--- Print Pdf Invoice ---*--- 06-07-2023
-    Private Sub OnExportInvoiceClick(sender As Object, e As EventArgs)
+    Private Sub OnExportInvoiceClick(sender As Object, e As EventArgs) Handles itemPrint.Click
         ' With no rows there is nothing to export, and returning here leaves the button enabled.
         If gvInvoices.RowCount = 0 Then Return
         ' Disabled while the dialog and export run, and enabled again whether the user saves or
@@ -43,7 +43,7 @@ Partial Public Class frmInvoiceData
     End Sub
     '//--- Print Pdf Invoice ---*--- 06-07-2023
 
-    Private Sub OnSaveKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnSaveKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpDateBegin.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Stops Enter from reaching the control, so the sent keystroke only moves focus to the
             ' next field.
@@ -52,7 +52,7 @@ Partial Public Class frmInvoiceData
         End If
     End Sub
 
-    Private Sub OnCancelKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnCancelKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpDateEnd.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             SendKeys.Send(StringTable2.GetString(11733))

@@ -42,6 +42,15 @@ Partial Class frmInvoiceData
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.tb_recherche = New System.Windows.Forms.TextBox()
+        Me.LabelX1 = New DevComponents.DotNetBar.LabelX()
+        Me.itemSelect = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemDisplay = New DevComponents.DotNetBar.ButtonItem()
+        Me.ItemListAll = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemPrint = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnReportSaleDate = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnReportPaidStatus = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemClose = New DevComponents.DotNetBar.ButtonItem()
         Me.toolbar.SuspendLayout()
         Me.groupbox_corps.SuspendLayout()
         Me.groupbox_entete.SuspendLayout()
@@ -65,6 +74,7 @@ Partial Class frmInvoiceData
         Me.toolbar.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.toolbar.ForeColor = System.Drawing.Color.Black
         Me.toolbar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.c_tls_affaires, Me.c_tls_client, Me.c_tls_type_opp, Me.c_tls_arrivee, Me.c_tls_proc_vente, Me.c_tls_abondement, Me.c_tls_chiffrage, Me.c_tls_facture, Me.c_tls_gestion_conte, Me.c_tls_config_env, Me.c_tls_facit})
+        Me.toolbar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemSelect, Me.itemDisplay, Me.ItemListAll, Me.itemExportXLS, Me.itemPrint, Me.btnReportSaleDate, Me.btnReportPaidStatus, Me.itemClose})
         Me.toolbar.LicenseKey = Nothing
         Me.toolbar.Location = New System.Drawing.Point(0, 0)
         Me.toolbar.Name = "toolbar"
@@ -91,7 +101,6 @@ Partial Class frmInvoiceData
         'c_tls_affaires
         '
         Me.c_tls_affaires.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_affaires.Image = CType(resources.GetObject("c_tls_affaires.Image"), System.Drawing.Image)
         Me.c_tls_affaires.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_affaires.Name = "c_tls_affaires"
         Me.c_tls_affaires.Text = "Affaires"
@@ -100,7 +109,6 @@ Partial Class frmInvoiceData
         'c_tls_client
         '
         Me.c_tls_client.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_client.Image = CType(resources.GetObject("c_tls_client.Image"), System.Drawing.Image)
         Me.c_tls_client.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_client.Name = "c_tls_client"
         Me.c_tls_client.Text = "Clients"
@@ -110,7 +118,6 @@ Partial Class frmInvoiceData
         '
         Me.c_tls_type_opp.BeginGroup = True
         Me.c_tls_type_opp.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_type_opp.Image = CType(resources.GetObject("c_tls_type_opp.Image"), System.Drawing.Image)
         Me.c_tls_type_opp.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_type_opp.Name = "c_tls_type_opp"
         Me.c_tls_type_opp.Text = "Offres"
@@ -119,7 +126,6 @@ Partial Class frmInvoiceData
         'c_tls_arrivee
         '
         Me.c_tls_arrivee.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_arrivee.Image = CType(resources.GetObject("c_tls_arrivee.Image"), System.Drawing.Image)
         Me.c_tls_arrivee.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_arrivee.Name = "c_tls_arrivee"
         Me.c_tls_arrivee.Text = "Arrivées"
@@ -128,7 +134,6 @@ Partial Class frmInvoiceData
         'c_tls_proc_vente
         '
         Me.c_tls_proc_vente.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_proc_vente.Image = CType(resources.GetObject("c_tls_proc_vente.Image"), System.Drawing.Image)
         Me.c_tls_proc_vente.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_proc_vente.Name = "c_tls_proc_vente"
         Me.c_tls_proc_vente.Text = "Procédure processus de vente"
@@ -138,7 +143,6 @@ Partial Class frmInvoiceData
         '
         Me.c_tls_abondement.BeginGroup = True
         Me.c_tls_abondement.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_abondement.Image = CType(resources.GetObject("c_tls_abondement.Image"), System.Drawing.Image)
         Me.c_tls_abondement.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_abondement.Name = "c_tls_abondement"
         Me.c_tls_abondement.Text = "Abandons"
@@ -150,7 +154,6 @@ Partial Class frmInvoiceData
         Me.c_tls_chiffrage.BeginGroup = True
         Me.c_tls_chiffrage.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
         Me.c_tls_chiffrage.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_chiffrage.Image = CType(resources.GetObject("c_tls_chiffrage.Image"), System.Drawing.Image)
         Me.c_tls_chiffrage.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_chiffrage.Name = "c_tls_chiffrage"
         Me.c_tls_chiffrage.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.c_tls_cmnd, Me.c_tls_devis, Me.c_tls_bl, Me.c_tls_bc})
@@ -160,25 +163,21 @@ Partial Class frmInvoiceData
         '
         'c_tls_cmnd
         '
-        Me.c_tls_cmnd.Image = CType(resources.GetObject("c_tls_cmnd.Image"), System.Drawing.Image)
         Me.c_tls_cmnd.Name = "c_tls_cmnd"
         Me.c_tls_cmnd.Text = "Commandes"
         '
         'c_tls_devis
         '
-        Me.c_tls_devis.Image = CType(resources.GetObject("c_tls_devis.Image"), System.Drawing.Image)
         Me.c_tls_devis.Name = "c_tls_devis"
         Me.c_tls_devis.Text = "Devis"
         '
         'c_tls_bl
         '
-        Me.c_tls_bl.Image = CType(resources.GetObject("c_tls_bl.Image"), System.Drawing.Image)
         Me.c_tls_bl.Name = "c_tls_bl"
         Me.c_tls_bl.Text = "Bons de livraison"
         '
         'c_tls_bc
         '
-        Me.c_tls_bc.Image = CType(resources.GetObject("c_tls_bc.Image"), System.Drawing.Image)
         Me.c_tls_bc.Name = "c_tls_bc"
         Me.c_tls_bc.Text = "Bons de commande"
         Me.c_tls_bc.Visible = False
@@ -187,7 +186,6 @@ Partial Class frmInvoiceData
         '
         Me.c_tls_facture.BeginGroup = True
         Me.c_tls_facture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_facture.Image = CType(resources.GetObject("c_tls_facture.Image"), System.Drawing.Image)
         Me.c_tls_facture.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_facture.Name = "c_tls_facture"
         Me.c_tls_facture.SubItemsExpandWidth = 14
@@ -197,7 +195,6 @@ Partial Class frmInvoiceData
         '
         Me.c_tls_gestion_conte.BeginGroup = True
         Me.c_tls_gestion_conte.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_gestion_conte.Image = CType(resources.GetObject("c_tls_gestion_conte.Image"), System.Drawing.Image)
         Me.c_tls_gestion_conte.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_gestion_conte.Name = "c_tls_gestion_conte"
         Me.c_tls_gestion_conte.PersonalizedMenus = DevComponents.DotNetBar.ePersonalizedMenus.Both
@@ -209,7 +206,6 @@ Partial Class frmInvoiceData
         'c_tls_suphist
         '
         Me.c_tls_suphist.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_suphist.Image = CType(resources.GetObject("c_tls_suphist.Image"), System.Drawing.Image)
         Me.c_tls_suphist.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_suphist.Name = "c_tls_suphist"
         Me.c_tls_suphist.Text = "Archifes"
@@ -217,7 +213,6 @@ Partial Class frmInvoiceData
         'c_tls_mile_proj
         '
         Me.c_tls_mile_proj.Checked = True
-        Me.c_tls_mile_proj.Image = CType(resources.GetObject("c_tls_mile_proj.Image"), System.Drawing.Image)
         Me.c_tls_mile_proj.Name = "c_tls_mile_proj"
         Me.c_tls_mile_proj.Text = "Milestone projets"
         '
@@ -225,7 +220,6 @@ Partial Class frmInvoiceData
         '
         Me.c_tls_config_env.BeginGroup = True
         Me.c_tls_config_env.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_config_env.Image = CType(resources.GetObject("c_tls_config_env.Image"), System.Drawing.Image)
         Me.c_tls_config_env.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_config_env.Name = "c_tls_config_env"
         Me.c_tls_config_env.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.c_tls_parametres, Me.c_tls_utilisateurs})
@@ -236,14 +230,12 @@ Partial Class frmInvoiceData
         'c_tls_parametres
         '
         Me.c_tls_parametres.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_parametres.Image = CType(resources.GetObject("c_tls_parametres.Image"), System.Drawing.Image)
         Me.c_tls_parametres.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_parametres.Name = "c_tls_parametres"
         Me.c_tls_parametres.Text = "Paramètres"
         '
         'c_tls_utilisateurs
         '
-        Me.c_tls_utilisateurs.Image = CType(resources.GetObject("c_tls_utilisateurs.Image"), System.Drawing.Image)
         Me.c_tls_utilisateurs.Name = "c_tls_utilisateurs"
         Me.c_tls_utilisateurs.Text = "Utilisateurs"
         '
@@ -251,7 +243,6 @@ Partial Class frmInvoiceData
         '
         Me.c_tls_facit.BeginGroup = True
         Me.c_tls_facit.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.c_tls_facit.Image = CType(resources.GetObject("c_tls_facit.Image"), System.Drawing.Image)
         Me.c_tls_facit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
         Me.c_tls_facit.Name = "c_tls_facit"
         Me.c_tls_facit.Text = "Facit"
@@ -268,6 +259,7 @@ Partial Class frmInvoiceData
         Me.groupbox_corps.Controls.Add(Me.Label1)
         Me.groupbox_corps.Controls.Add(Me.Label2)
         Me.groupbox_corps.Controls.Add(Me.tb_recherche)
+        Me.groupbox_corps.Controls.Add(Me.LabelX1)
         Me.groupbox_corps.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.groupbox_corps.ForeColor = System.Drawing.Color.Black
         Me.groupbox_corps.Location = New System.Drawing.Point(344, 114)
@@ -286,9 +278,9 @@ Partial Class frmInvoiceData
         Me.groupbox_entete.Controls.Add(Me.DtpMax)
         Me.groupbox_entete.Controls.Add(Me.lbl_min)
         Me.groupbox_entete.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.groupbox_entete.Location = New System.Drawing.Point(344, 90)
+        Me.groupbox_entete.Location = New System.Drawing.Point(6, 16)
         Me.groupbox_entete.Name = "groupbox_entete"
-        Me.groupbox_entete.Size = New System.Drawing.Size(816, 18)
+        Me.groupbox_entete.Size = New System.Drawing.Size(804, 52)
         Me.groupbox_entete.TabIndex = 27
         Me.groupbox_entete.TabStop = False
         Me.groupbox_entete.Text = "RECHERCHE"
@@ -300,9 +292,8 @@ Partial Class frmInvoiceData
         Me.Button4.FlatAppearance.BorderColor = System.Drawing.Color.DimGray
         Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.Button4.Font = New System.Drawing.Font("Segoe UI", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.Image = CType(resources.GetObject("Button4.Image"), System.Drawing.Image)
         Me.Button4.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button4.Location = New System.Drawing.Point(970, 44)
+        Me.Button4.Location = New System.Drawing.Point(700, 16)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(32, 30)
         Me.Button4.TabIndex = 64
@@ -313,7 +304,7 @@ Partial Class frmInvoiceData
         'Dtpmin
         '
         Me.Dtpmin.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.Dtpmin.Location = New System.Drawing.Point(10111, 668)
+        Me.Dtpmin.Location = New System.Drawing.Point(80, 20)
         Me.Dtpmin.Name = "Dtpmin"
         Me.Dtpmin.Size = New System.Drawing.Size(158, 21)
         Me.Dtpmin.TabIndex = 70
@@ -324,7 +315,7 @@ Partial Class frmInvoiceData
         Me.lbl_max.AutoSize = True
         Me.lbl_max.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_max.ForeColor = System.Drawing.Color.Black
-        Me.lbl_max.Location = New System.Drawing.Point(10304, 696)
+        Me.lbl_max.Location = New System.Drawing.Point(250, 24)
         Me.lbl_max.Name = "lbl_max"
         Me.lbl_max.Size = New System.Drawing.Size(21, 13)
         Me.lbl_max.TabIndex = 69
@@ -333,7 +324,7 @@ Partial Class frmInvoiceData
         'DtpMax
         '
         Me.DtpMax.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.DtpMax.Location = New System.Drawing.Point(10424, 690)
+        Me.DtpMax.Location = New System.Drawing.Point(280, 20)
         Me.DtpMax.Name = "DtpMax"
         Me.DtpMax.Size = New System.Drawing.Size(158, 21)
         Me.DtpMax.TabIndex = 68
@@ -344,7 +335,7 @@ Partial Class frmInvoiceData
         Me.lbl_min.AutoSize = True
         Me.lbl_min.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_min.ForeColor = System.Drawing.Color.Black
-        Me.lbl_min.Location = New System.Drawing.Point(10272, 673)
+        Me.lbl_min.Location = New System.Drawing.Point(10, 24)
         Me.lbl_min.Name = "lbl_min"
         Me.lbl_min.Size = New System.Drawing.Size(53, 13)
         Me.lbl_min.TabIndex = 67
@@ -364,11 +355,58 @@ Partial Class frmInvoiceData
         Me.grid.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         GridLevelNode1.RelationName = "Level1"
         Me.grid.LevelTree.Nodes.AddRange(New DevExpress.XtraGrid.GridLevelNode() {GridLevelNode1})
-        Me.grid.Location = New System.Drawing.Point(350, 134)
+        Me.grid.Location = New System.Drawing.Point(6, 104)
         Me.grid.MainView = Me.gridview
         Me.grid.Name = "grid"
-        Me.grid.Size = New System.Drawing.Size(804, 618)
+        Me.grid.Size = New System.Drawing.Size(804, 500)
         Me.grid.TabIndex = 56
+        '
+        'LabelX1
+        '
+        Me.LabelX1.Location = New System.Drawing.Point(6, 608)
+        Me.LabelX1.Name = "LabelX1"
+        Me.LabelX1.Size = New System.Drawing.Size(804, 20)
+        Me.LabelX1.TabIndex = 71
+        '
+        'itemSelect
+        '
+        Me.itemSelect.Name = "itemSelect"
+        Me.itemSelect.Text = "Select"
+        '
+        'itemDisplay
+        '
+        Me.itemDisplay.Name = "itemDisplay"
+        Me.itemDisplay.Text = "Display"
+        '
+        'ItemListAll
+        '
+        Me.ItemListAll.Name = "ItemListAll"
+        Me.ItemListAll.Text = "List all"
+        '
+        'itemExportXLS
+        '
+        Me.itemExportXLS.Name = "itemExportXLS"
+        Me.itemExportXLS.Text = "Excel"
+        '
+        'itemPrint
+        '
+        Me.itemPrint.Name = "itemPrint"
+        Me.itemPrint.Text = "PDF"
+        '
+        'btnReportSaleDate
+        '
+        Me.btnReportSaleDate.Name = "btnReportSaleDate"
+        Me.btnReportSaleDate.Text = "Sales by date"
+        '
+        'btnReportPaidStatus
+        '
+        Me.btnReportPaidStatus.Name = "btnReportPaidStatus"
+        Me.btnReportPaidStatus.Text = "Period list"
+        '
+        'itemClose
+        '
+        Me.itemClose.Name = "itemClose"
+        Me.itemClose.Text = "Close"
         Me.grid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gridview})
         '
         'gridview
@@ -401,10 +439,9 @@ Partial Class frmInvoiceData
         Me.bt_valider.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer))
         Me.bt_valider.Cursor = System.Windows.Forms.Cursors.Hand
         Me.bt_valider.ForeColor = System.Drawing.Color.Black
-        Me.bt_valider.Image = CType(resources.GetObject("bt_valider.Image"), System.Drawing.Image)
-        Me.bt_valider.Location = New System.Drawing.Point(10084, 570)
+        Me.bt_valider.Location = New System.Drawing.Point(450, 18)
         Me.bt_valider.Name = "bt_valider"
-        Me.bt_valider.Size = New System.Drawing.Size(277, 29)
+        Me.bt_valider.Size = New System.Drawing.Size(120, 29)
         Me.bt_valider.TabIndex = 61
         Me.bt_valider.UseVisualStyleBackColor = False
         '
@@ -414,7 +451,7 @@ Partial Class frmInvoiceData
         Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer))
         Me.Label1.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.ForeColor = System.Drawing.Color.Black
-        Me.Label1.Location = New System.Drawing.Point(10276, 638)
+        Me.Label1.Location = New System.Drawing.Point(400, 78)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(49, 13)
         Me.Label1.TabIndex = 65
@@ -426,7 +463,7 @@ Partial Class frmInvoiceData
         Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer))
         Me.Label2.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.ForeColor = System.Drawing.Color.Black
-        Me.Label2.Location = New System.Drawing.Point(10263, 599)
+        Me.Label2.Location = New System.Drawing.Point(10, 78)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(62, 13)
         Me.Label2.TabIndex = 63
@@ -437,7 +474,7 @@ Partial Class frmInvoiceData
         Me.tb_recherche.BackColor = System.Drawing.Color.White
         Me.tb_recherche.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tb_recherche.ForeColor = System.Drawing.Color.Black
-        Me.tb_recherche.Location = New System.Drawing.Point(10415, 629)
+        Me.tb_recherche.Location = New System.Drawing.Point(100, 74)
         Me.tb_recherche.Name = "tb_recherche"
         Me.tb_recherche.Size = New System.Drawing.Size(199, 21)
         Me.tb_recherche.TabIndex = 62
@@ -454,7 +491,6 @@ Partial Class frmInvoiceData
         Me.Controls.Add(Me.toolbar)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -471,6 +507,24 @@ Partial Class frmInvoiceData
         CType(Me.gridview, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
+        ' The other pieces name the same controls once more; those names refer to the same instances.
+        Me.MetroToolbar1 = Me.toolbar
+        Me.MainToolbar = Me.toolbar
+        Me.GroupBox1 = Me.groupbox_entete
+        Me.GroupBox2 = Me.groupbox_corps
+        Me.InvoiceGroupBox = Me.groupbox_corps
+        Me.dtpDateBegin = Me.Dtpmin
+        Me.dtpDateEnd = Me.DtpMax
+        Me.btnSearchDate = Me.bt_valider
+        Me.txtSearch = Me.tb_recherche
+        Me.InputTextBox = Me.tb_recherche
+        Me.lblRecordCount = Me.Label1
+        Me.FooterLabel = Me.Label1
+        Me.StatusLabel = Me.LabelX1
+        Me.dgvData = Me.grid
+        Me.DataGrid = Me.grid
+        Me.GridView1 = Me.gridview
+        Me.DataGridView = Me.gridview
     End Sub
     Friend WithEvents toolbar As DevComponents.DotNetBar.Metro.MetroToolbar
     Friend WithEvents ltitre As DevComponents.DotNetBar.LabelX

@@ -50,7 +50,7 @@ Partial Public Class frmInvoiceData
     ''' </summary>
     Private _comboBoxData As clsComboBoxData = New clsComboBoxData
     Private _dataBase As clsDataBase = New clsDataBase
-    Private _dataGrid As clsDataGrid = New clsDataGrid
+    Private _gridData As clsDataGrid = New clsDataGrid
     ''' <summary>
     ''' This stays Nothing until it is assigned, so code that reads it must handle Nothing.
     ''' </summary>

@@ -40,7 +40,8 @@ Partial Friend NotInheritable Class ReportContext
 
         Friend ReadOnly Property DocType As Form
             Get
-                Return ConfirmPrompt
+                ' The invoice pick, whose choice (DatabaseModule.UserName) the copies list reads.
+                Return Global.BelriRia.My.MyProject.Forms.frmInvoiceData
             End Get
         End Property
     End Class
