@@ -71,7 +71,7 @@ Partial Public Class frmInvoiceData
         Dim AmountGroupItem As DevExpress.XtraGrid.GridGroupSummaryItem = gvTransactions.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, StringTable2.GetString(17092))
     End Sub
 
-    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemClose.Click
+    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Dispose()
     End Sub
 

@@ -50,7 +50,6 @@ Partial Class frmInvoiceData
         Me.itemPrint = New DevComponents.DotNetBar.ButtonItem()
         Me.btnReportSaleDate = New DevComponents.DotNetBar.ButtonItem()
         Me.btnReportPaidStatus = New DevComponents.DotNetBar.ButtonItem()
-        Me.itemClose = New DevComponents.DotNetBar.ButtonItem()
         Me.toolbar.SuspendLayout()
         Me.groupbox_corps.SuspendLayout()
         Me.groupbox_entete.SuspendLayout()
@@ -74,7 +73,7 @@ Partial Class frmInvoiceData
         Me.toolbar.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.toolbar.ForeColor = System.Drawing.Color.Black
         Me.toolbar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.c_tls_affaires, Me.c_tls_client, Me.c_tls_type_opp, Me.c_tls_arrivee, Me.c_tls_proc_vente, Me.c_tls_abondement, Me.c_tls_chiffrage, Me.c_tls_facture, Me.c_tls_gestion_conte, Me.c_tls_config_env, Me.c_tls_facit})
-        Me.toolbar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemSelect, Me.itemDisplay, Me.ItemListAll, Me.itemExportXLS, Me.itemPrint, Me.btnReportSaleDate, Me.btnReportPaidStatus, Me.itemClose})
+        Me.toolbar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemSelect, Me.itemDisplay, Me.ItemListAll, Me.itemExportXLS, Me.itemPrint, Me.btnReportSaleDate, Me.btnReportPaidStatus})
         Me.toolbar.LicenseKey = Nothing
         Me.toolbar.Location = New System.Drawing.Point(0, 0)
         Me.toolbar.Name = "toolbar"
@@ -402,11 +401,6 @@ Partial Class frmInvoiceData
         '
         Me.btnReportPaidStatus.Name = "btnReportPaidStatus"
         Me.btnReportPaidStatus.Text = "Period list"
-        '
-        'itemClose
-        '
-        Me.itemClose.Name = "itemClose"
-        Me.itemClose.Text = "Close"
         Me.grid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gridview})
         '
         'gridview
@@ -439,7 +433,7 @@ Partial Class frmInvoiceData
         Me.bt_valider.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer))
         Me.bt_valider.Cursor = System.Windows.Forms.Cursors.Hand
         Me.bt_valider.ForeColor = System.Drawing.Color.Black
-        Me.bt_valider.Location = New System.Drawing.Point(450, 18)
+        Me.bt_valider.Location = New System.Drawing.Point(560, 72)
         Me.bt_valider.Name = "bt_valider"
         Me.bt_valider.Size = New System.Drawing.Size(120, 29)
         Me.bt_valider.TabIndex = 61
