@@ -75,7 +75,7 @@ Partial Public Class frmInvoiceData
         Me.Dispose()
     End Sub
 
-    Private Sub OnDetailButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDetailButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemSelect.Click
         Me.OnCheckInvoiceClick(sender, e)
     End Sub
 
