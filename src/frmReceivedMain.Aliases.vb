@@ -240,10 +240,10 @@ Partial Public Class frmReceivedMain
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs)
-        SaveReceivedRecord(sender, e)
+        SaveAndClose(sender, e)
     End Sub
 
     Private Sub cmdCloseForm_Click(ByVal sender As Object, ByVal e As EventArgs)
-        ConfirmClose(sender, e)
+        FormCloser.Attach(Me)
     End Sub
 End Class

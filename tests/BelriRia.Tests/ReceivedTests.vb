@@ -64,6 +64,18 @@ Public Class ReceivedTests
         Assert.Single(EntryWindows())
     End Sub
 
+    <Fact>
+    Public Sub F11PutsTheListBackToBrowsingAndF9ClosesIt()
+        Dim list As frmReceivedMain = ReceivedList()
+        list.NavFirstItem.Enabled = False
+
+        WindowActions.KeyDown(list, Keys.F11)
+        Assert.True(list.NavFirstItem.Enabled)
+
+        WindowActions.KeyDown(list, Keys.F9)
+        Assert.True(list.IsDisposed)
+    End Sub
+
     <Theory>
     <InlineData(0, True)>
     <InlineData(1, False)>
