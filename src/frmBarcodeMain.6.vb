@@ -109,7 +109,7 @@ Partial Public Class frmBarcodeMain
         Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
     End Sub
 
-    Private Sub HandleActionClick(sender As Object, e As EventArgs)
+    Private Sub HandleActionClick(sender As Object, e As EventArgs) Handles txtSearch.Enter
         StringDateHelpers.ClearInputLanguages()
     End Sub
 

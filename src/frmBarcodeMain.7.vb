@@ -92,6 +92,13 @@ Partial Public Class frmBarcodeMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Prints the labels that Preview laid out in the viewer.
+    ''' </summary>
+    Private Sub PrintLabels(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        If arvBarcode.Document IsNot Nothing Then arvBarcode.Document.Print(True, True)
+    End Sub
+
     Private Sub ApplyFormDefaults(ByVal sender As System.Object, ByVal e As System.EventArgs)
         SlotHolder062.Run(Me)
         XericHolder.Invoke(Me)

@@ -55,4 +55,33 @@ Public Class BarcodeTests
         Assert.Equal("Tea green", _form.listBarcode.Rows(0).Cells(1).Value)
         Assert.Equal("3.50", _form.listBarcode.Rows(0).Cells(4).Value)
     End Sub
+
+    <Fact>
+    Public Sub TheA7HorseLabelsLeaveTheSlotsBeforeTheStartBlankThenPrintEachRowAsManyTimesAsItsQuantity()
+        _form.listBarcode.Rows.Add("8851234567890", "Green tea", "15.5", "1")
+        _form.listBarcode.Rows.Add("8859876543210", "Rice", "189", "2")
+        _form.BeginA7ComboBox.Items.AddRange(New Object() {"1", "2", "3"})
+        _form.BeginA7ComboBox.SelectedIndex = 2
+        Dim report As New arBarcodeHorseA7()
+        Dim printed As New List(Of String)
+        AddHandler report.FetchData, Sub(sender, e) printed.Add(report.Barcode1.Text)
+
+        report.Run()
+
+        Assert.Equal({"", "", "", "8851234567890", "8859876543210", "8859876543210"}, printed.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub PrintSendsThePreviewedLabelsToThePrinter()
+        _form.listBarcode.Rows.Add("8851234567890", "Green tea", "15.5", "1")
+        Dim report As New arBarcodeA4()
+        report.Run()
+        _form.arvBarcode.Document = report.Document
+
+        ' No printer is installed here, so the print dialog is cancelled.
+        Using answers As New ModalAnswers(pressOK:=False)
+            WindowActions.Raise(_form.btnPrint, "OnClick", EventArgs.Empty)
+            Assert.Single(answers.Shown)
+        End Using
+    End Sub
 End Class
