@@ -34,7 +34,7 @@ Partial Public Class frmReceivedDetail
 
 #Region "Godown Combo Events"
 
-    Private Sub OnLoadComboData(sender As Object, e As EventArgs)
+    Private Sub OnLoadComboData(sender As Object, e As EventArgs) Handles cmbGodown.DoubleClick
         DatabaseModule.Caption = StringTable2.GetString(24949)
         Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         ' If the reader is not open after MeterHolder runs, nothing is loaded and the combo is

@@ -18,6 +18,8 @@ Partial Public Class frmReceivedDetail
         If e.KeyCode = Keys.Down Then
             e.SuppressKeyPress = True
             CurrencyTextBoxX7.Focus()
+        ElseIf e.KeyCode = Keys.Enter Then
+            SaveReceivedDetails(txtRec.Text)
         End If
 
     End Sub

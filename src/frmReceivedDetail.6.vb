@@ -100,7 +100,11 @@ Partial Public Class frmReceivedDetail
         Support.XericHolder.Invoke(Me)
     End Sub
 
+    ''' <summary>
+    ''' An entry opened from the received list loads its items by the number the list handed on.
+    ''' </summary>
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
+        If txtReceivedNo.Text <> "" Then LoadReceivedDetails("ReceivedID", "ReceivedNo", txtReceivedNo.Text)
     End Sub
 
 End Class

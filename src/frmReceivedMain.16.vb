@@ -37,13 +37,17 @@ Partial Public Class frmReceivedMain
 
     ''' <summary>
     ''' Lists the received entries between the two dates (by product when byProduct is set) and
-    ''' lays out the grid's columns.
+    ''' lays out the grid's columns; the product list is grouped by product with its subtotals.
     ''' </summary>
     Private Sub SearchByCode(ByVal dateBegin As Date, ByVal dateEnd As Date, ByVal byProduct As Boolean)
         Support.DatabaseModule.StartTime = dateBegin
         Support.DatabaseModule.EndTime = dateEnd
         FilterGridControl.DataSource = LoadReceivedData(CByte(If(byProduct, 1, 0)))
         ConfigureGridColumns()
+        If byProduct Then
+            GroupAllDataProduct()
+            GroupProductSale()
+        End If
     End Sub
 
     ''' <summary>
@@ -117,6 +121,7 @@ Partial Public Class frmReceivedMain
     Private Sub openXtraform(ByVal title As String, ByVal window As frmReceivedDetail, ByVal mode As Integer, ByVal receivedNo As String)
         window.Text = title
         window.ReadOnly = mode <> 3
+        window.txtReceivedNo.Text = receivedNo
         window.Show()
     End Sub
 

@@ -206,6 +206,7 @@ Partial Public Class frmReceivedMain
             If chkTaxView.Checked = True Then
                 GridControl1.DataSource = BuildReceivedTable2(False, 0)
                 InitializeReceivedGrid2()
+                GroupAllDataTax()
                 Me.Refresh()
             Else
                 GridControl1.DataSource = BuildReceivedTable(False, 0)

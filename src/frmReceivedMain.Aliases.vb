@@ -220,7 +220,7 @@ Partial Public Class frmReceivedMain
     End Sub
 
     Private Function BuildReceivedTable2(ByVal kind As Byte, ByVal number As Integer) As DataTable
-        Return BuildReceivedTable(kind, number)
+        Return BuildReceivedTable(kind)
     End Function
 
     Private Function LoadReceivedList(ByVal mode As Byte) As DataTable

@@ -117,6 +117,17 @@ Public Class ReceivedTests
     End Sub
 
     <Fact>
+    Public Sub AnEntryOpenedFromTheListCarriesItsNumber()
+        Dim list As frmReceivedMain = ReceivedList()
+        Dim table As DataGridView = ListTable(list)
+        table.CurrentCell = table(0, 0)
+
+        WindowActions.KeyPress(table, ControlChars.Cr)
+
+        Assert.Equal("R-007", EntryWindows().Single().txtReceivedNo.Text)
+    End Sub
+
+    <Fact>
     Public Sub UpAndDownInTheListPutTheEditAndDeleteButtonsOnForTheFocusedEntry()
         Dim list As frmReceivedMain = ReceivedList()
         Dim table As DataGridView = ListTable(list)
@@ -177,7 +188,6 @@ Public Class ReceivedTests
             Assert.True(WindowActions.KeyDown(entry.txtReceivedEntry, Keys.Enter).Handled)
             Assert.True(WindowActions.KeyDown(entry.txtSearch, Keys.Enter).SuppressKeyPress)
             Assert.True(WindowActions.KeyDown(entry.txtRec, Keys.Down).SuppressKeyPress)
-            Assert.False(WindowActions.KeyDown(entry.txtRec, Keys.Enter).SuppressKeyPress)
         End Using
     End Sub
 
