@@ -33,7 +33,7 @@ Partial Public Class frmStockMain
         ' The shared connection is opened only in that one state. In any other state it is used as
         ' it is.
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(136880) Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
         count = ResourceReader.ReadInt32(136884)
         While DatabaseModule.Reader.Read()

@@ -38,6 +38,8 @@ Partial Class frmStockMain
         Me.labelX2 = New System.Windows.Forms.Label()
         Me.lbl_other_criteria = New System.Windows.Forms.Label()
         Me.txt_search = New System.Windows.Forms.TextBox()
+        Me.lblRecordCount = New System.Windows.Forms.Label()
+        Me.chkNonSaleItems = New System.Windows.Forms.CheckBox()
         Me.metroToolbar1.SuspendLayout()
         Me.panel_criteria.SuspendLayout()
         Me.panel_data.SuspendLayout()
@@ -251,6 +253,8 @@ Partial Class frmStockMain
         Me.panel_criteria.Controls.Add(Me.labelX2)
         Me.panel_criteria.Controls.Add(Me.lbl_other_criteria)
         Me.panel_criteria.Controls.Add(Me.txt_search)
+        Me.panel_criteria.Controls.Add(Me.lblRecordCount)
+        Me.panel_criteria.Controls.Add(Me.chkNonSaleItems)
         Me.panel_criteria.Location = New System.Drawing.Point(0, 0)
         Me.panel_criteria.Name = "panel_criteria"
         Me.panel_criteria.Size = New System.Drawing.Size(1256, 640)
@@ -411,6 +415,21 @@ Partial Class frmStockMain
         Me.txt_search.Size = New System.Drawing.Size(250, 22)
         Me.txt_search.TabIndex = 10
         '
+        'lblRecordCount
+        '
+        Me.lblRecordCount.AutoSize = True
+        Me.lblRecordCount.Location = New System.Drawing.Point(70, 0)
+        Me.lblRecordCount.Name = "lblRecordCount"
+        Me.lblRecordCount.TabIndex = 11
+        '
+        'chkNonSaleItems
+        '
+        Me.chkNonSaleItems.AutoSize = True
+        Me.chkNonSaleItems.Location = New System.Drawing.Point(250, 0)
+        Me.chkNonSaleItems.Name = "chkNonSaleItems"
+        Me.chkNonSaleItems.TabIndex = 12
+        Me.chkNonSaleItems.Text = "Non-sale items"
+        '
         'frmStockMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
@@ -432,7 +451,66 @@ Partial Class frmStockMain
         CType(Me.gc_main, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.gv_main, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
-
+        '
+        'The pieces' other names for the toolbar's items, the grid, the search box, the dates and
+        'the refresh button
+        '
+        Me.MainToolbar = Me.metroToolbar1
+        Me.itemAdd = Me.bni_add
+        Me.itemEdit = Me.bni_Edit
+        Me.itemDelete = Me.bni_Delete
+        Me.itemExport = Me.bni_Export
+        Me.itemPrint = Me.bni_Print
+        Me.dgvData = Me.gc_main
+        Me.StockGrid = Me.gc_main
+        Me.GridView1 = Me.gv_main
+        Me.StockGridView = Me.gv_main
+        Me.txtSearch = Me.txt_search
+        Me.SearchTextBox = Me.txt_search
+        Me.dtpDateBegin = Me.dtp_start
+        Me.FromDatePicker = Me.dtp_start
+        Me.dtpDateEnd = Me.dtp_end
+        Me.ToDatePicker = Me.dtp_end
+        Me.btnRefresh = Me.btn_refresh
+        Me.RefreshButton = Me.btn_refresh
+        Me.GroupBox1 = Me.panel_data
+        Me.GroupBox2 = Me.panel_criteria
+        Me.ItemsGroupBox = Me.panel_criteria
+        Me.FilterGroupBox = Me.panel_data
     End Sub
+
+    Friend WithEvents bni_First As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Back As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Next As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Last As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_add As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Edit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Delete As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Refresh As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Print As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_printer As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Export As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Transfer As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_Filter As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_RecInForEvidence As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_RecOutForEvidence As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_InvTrans As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_ExcecuteStock As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_StockController As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bni_NewStockControllerTransaction As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents panel_criteria As System.Windows.Forms.GroupBox
+    Friend WithEvents panel_data As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_refresh As System.Windows.Forms.Button
+    Friend WithEvents dtp_end As System.Windows.Forms.DateTimePicker
+    Friend WithEvents labelX3 As System.Windows.Forms.Label
+    Friend WithEvents dtp_start As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lbl_start As System.Windows.Forms.Label
+    Friend WithEvents gc_main As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gv_main As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btn_ToolsPanel As System.Windows.Forms.Button
+    Friend WithEvents labelX2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_other_criteria As System.Windows.Forms.Label
+    Friend WithEvents txt_search As System.Windows.Forms.TextBox
+    Friend WithEvents chkNonSaleItems As System.Windows.Forms.CheckBox
 
 End Class
