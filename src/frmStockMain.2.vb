@@ -14,13 +14,13 @@ Partial Public Class frmStockMain
     Private Sub OnNoAction(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub OnFormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub OnFormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Runs on close so the ribbon and previous skin come back for the remaining screens.
         ShowRibbonBar(Me)
         SwitchToPreviousSkin(Me)
     End Sub
 
-    Private Sub OnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyData carries the modifier bits, so only exact combinations match; Ctrl+Shift+S
         ' matches none of the branches below.
         Dim modeEcran As System.Windows.Forms.Keys = CType(e.KeyData, System.Windows.Forms.Keys)
@@ -55,7 +55,7 @@ Partial Public Class frmStockMain
 
     End Sub
 
-    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         LogEvent(LogFile, Me.Name & " - Starting Loading " & Me.Name & " screen ... ")
 

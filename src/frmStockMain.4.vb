@@ -109,7 +109,7 @@ Partial Public Class frmStockMain
         Me.Dispose()
     End Sub
 
-    Private Sub grd_StockData_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub grd_StockData_DoubleClick(sender As Object, e As EventArgs) Handles gv_main.DoubleClick
         Dim SelectedId As Long
         If TryCast(grd_StockData.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount = ResourceReader.ReadInt32(135988) Then
 
@@ -132,14 +132,25 @@ Partial Public Class frmStockMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Shows the received entry window for the stock entry (one at a time: an open one is reused),
+    ''' as the received list does.
+    ''' </summary>
     Private Sub ShowStockDetail()
+        Dim entry As frmReceivedDetail = Application.OpenForms.OfType(Of frmReceivedDetail)().FirstOrDefault()
+        If entry Is Nothing Then
+            entry = New frmReceivedDetail()
+            entry.Text = Me.Text
+            entry.Dock = DockStyle.Fill
+        End If
+        entry.Show()
     End Sub
 
     Private Sub chk_StockAll_ValueChanged(sender As Object, e As EventArgs)
 
     End Sub
 
-    Private Sub btnShow_Click(sender As Object, e As EventArgs)
+    Private Sub btnShow_Click(sender As Object, e As EventArgs) Handles bni_add.Click
         ' In quiet mode, a pending-records count above the limit shows a message and stops before
         ' any flag changes.
         If AppFlags.IsQuietMode Then

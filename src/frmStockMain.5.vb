@@ -6,7 +6,7 @@ Imports Support
 Partial Public Class frmStockMain
     Inherits Form
 
-    Private Sub ApplyDisplaySettings(sender As Object, e As EventArgs)
+    Private Sub ApplyDisplaySettings(sender As Object, e As EventArgs) Handles btn_refresh.Click
         grdStockView.DataSource = LoadStockData(ResourceReader.ReadInt32(136048) <> 0, ResourceReader.ReadInt32(136052))
         ' Columns are configured after binding, so settings apply to the freshly loaded data.
         ConfigureGridColumns()
@@ -20,7 +20,7 @@ Partial Public Class frmStockMain
         SearchStock(sender, e)
     End Sub
 
-    Private Sub HandleStockKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub HandleStockKeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_search.KeyPress
         Dim isEmpty As Boolean
         isEmpty = Trim(txtSearchStock.Text) = "" Or Len(Trim(txtSearchStock.Text)) = ResourceReader.ReadInt32(136068)
         ' Blank search text exits before the key is checked, so Enter on empty text never reloads
@@ -45,14 +45,14 @@ Partial Public Class frmStockMain
     ''' Setting SuppressKeyPress stops the KeyPress event for this Enter, so the key does not also
     ''' arrive as a typed character.
     ''' </summary>
-    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles txt_search.KeyDown
         If e.KeyCode = Keys.Enter Then
             Call SearchStock(sender, e)
             e.SuppressKeyPress = True
         End If
     End Sub
 
-    Private Sub AddStockItem(sender As Object, e As EventArgs)
+    Private Sub AddStockItem(sender As Object, e As EventArgs) Handles bni_Refresh.Click
         If dgvStockView.RowCount = ResourceReader.ReadInt32(136132) Then
             Exit Sub
         End If
@@ -67,7 +67,7 @@ Partial Public Class frmStockMain
         dgvStockView.Columns(StringTable2.GetString(235996)).Visible = ResourceReader.ReadInt32(136144) <> 0
     End Sub
 
-    Private Sub BuildGroupSummaries(sender As Object, e As EventArgs)
+    Private Sub BuildGroupSummaries(sender As Object, e As EventArgs) Handles bni_RecInForEvidence.Click
         If dgvStockView.RowCount = ResourceReader.ReadInt32(136148) Then
             Exit Sub
         End If

@@ -54,7 +54,7 @@ Partial Public Class frmStockMain
         Return _stockTable
     End Function
 
-    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bni_Filter.Click
         Dim dlg As DialogResult = ReportContext.ActiveDocument.OptionsDialog.ShowDialog()
         If DatabaseModule.IsInitialized = CBool(ResourceReader.ReadInt32(136936)) Then Exit Sub
         DxGrid1.DataSource = BuildStockTable(CByte(ResourceReader.ReadInt32(136940)))
@@ -62,7 +62,7 @@ Partial Public Class frmStockMain
         Me.Refresh()
     End Sub
 
-    Private Sub OnExportClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnExportClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles bni_Export.Click
         Dim saveDlg As SaveFileDialog
         If GridView1.RowCount = ResourceReader.ReadInt32(136944) Then Exit Sub
         saveDlg = New SaveFileDialog()

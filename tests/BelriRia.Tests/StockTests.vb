@@ -1,0 +1,105 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Support
+
+''' <summary>
+''' The stock window as the start page's stock tile opens it (a child of the main window): its
+''' load, its toolbar's new entry, delete, options and Excel items.
+''' </summary>
+Public Class StockTests
+    Implements IDisposable
+
+    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+    Private ReadOnly _quiet As Boolean = AppFlags.IsQuietMode
+
+    Public Sub New()
+        DatabaseModule.OpenConnection(_path)
+        AddHandler Application.ThreadException, _onError
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ReportContext.ActiveDocument.OptionsDialog = Nothing
+        WindowActions.CloseAll()
+        AppFlags.IsQuietMode = _quiet
+        RemoveHandler Application.ThreadException, _onError
+        DatabaseModule.Connection.Close()
+        File.Delete(_path)
+    End Sub
+
+    Private Function StockWindow() As frmStockMain
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        Dim stock As frmStockMain = Global.BelriRia.My.MyProject.Forms.frmStockMain
+        stock.MdiParent = main
+        stock.Dock = DockStyle.Fill
+        stock.Show()
+        Return stock
+    End Function
+
+    ''' <summary>A listed stock entry, as the grid shows the stock table's rows.</summary>
+    Private Shared Sub ListOneEntry(ByVal stock As frmStockMain)
+        Dim table As New DataTable()
+        table.Columns.Add("StockID", GetType(Integer))
+        table.Rows.Add(4)
+        stock.gc_main.DataSource = table
+    End Sub
+
+    Private Shared Function ToolbarItem(ByVal stock As frmStockMain, ByVal text As String) As ToolStripItem
+        Dim strip As ToolStrip = stock.metroToolbar1.Controls.OfType(Of ToolStrip)().Single()
+        Dim items = strip.Items.Cast(Of ToolStripItem)().Concat(strip.Items.OfType(Of ToolStripDropDownItem)().SelectMany(Function(d) d.DropDownItems.Cast(Of ToolStripItem)()))
+        Return items.First(Function(view) view.Text = text)
+    End Function
+
+    <Fact>
+    Public Sub OpeningTheWindowLaysOutItsStockColumns()
+        Dim stock As frmStockMain = StockWindow()
+
+        Assert.Equal(5, stock.gv_main.Columns.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AddOpensTheEntryWindow()
+        AppFlags.IsQuietMode = False
+        Dim stock As frmStockMain = StockWindow()
+
+        ToolbarItem(stock, stock.bni_add.Text).PerformClick()
+
+        Assert.Single(Application.OpenForms.OfType(Of frmReceivedDetail)())
+    End Sub
+
+    <Fact>
+    Public Sub AnUnregisteredCopyOnlyTellsWhyItDeletesNothing()
+        AppFlags.IsQuietMode = True
+        Dim stock As frmStockMain = StockWindow()
+        ListOneEntry(stock)
+
+        Using answers As New ModalAnswers()
+            ToolbarItem(stock, stock.bni_Delete.Text).PerformClick()
+            Assert.Single(answers.Shown)
+        End Using
+        Assert.Equal(1, stock.gv_main.RowCount)
+    End Sub
+
+    <Fact>
+    Public Sub FilterShowsTheOptionsWindow()
+        Dim stock As frmStockMain = StockWindow()
+        Dim options As New Form()
+        ReportContext.ActiveDocument.OptionsDialog = options
+
+        Using answers As New ModalAnswers()
+            DirectCast(ToolbarItem(stock, stock.bni_Filter.Text), ToolStripSplitButton).PerformButtonClick()
+            Assert.Equal({NameOf(Form)}, answers.Shown.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExportAsksWhereToSaveTheListedStock()
+        Dim stock As frmStockMain = StockWindow()
+        ListOneEntry(stock)
+
+        Using answers As New ModalAnswers(pressOK:=False)
+            ToolbarItem(stock, stock.bni_Export.Text).PerformClick()
+            Assert.Single(answers.Shown)
+        End Using
+    End Sub
+End Class
