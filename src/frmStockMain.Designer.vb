@@ -255,6 +255,7 @@ Partial Class frmStockMain
         Me.panel_criteria.Controls.Add(Me.txt_search)
         Me.panel_criteria.Controls.Add(Me.lblRecordCount)
         Me.panel_criteria.Controls.Add(Me.chkNonSaleItems)
+        Me.panel_criteria.Dock = System.Windows.Forms.DockStyle.Fill
         Me.panel_criteria.Location = New System.Drawing.Point(0, 0)
         Me.panel_criteria.Name = "panel_criteria"
         Me.panel_criteria.Size = New System.Drawing.Size(1256, 640)
@@ -344,10 +345,10 @@ Partial Class frmStockMain
         Me.gc_main.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         MetroConsolidateLevelNode1.RelationName = ""
         Me.gc_main.LevelTree.Nodes.AddRange(New DevExpress.XtraGrid.GridLevelNode() {MetroConsolidateLevelNode1})
-        Me.gc_main.Location = New System.Drawing.Point(0, 21)
+        Me.gc_main.Location = New System.Drawing.Point(0, 48)
         Me.gc_main.MainView = Me.gv_main
         Me.gc_main.Name = "gc_main"
-        Me.gc_main.Size = New System.Drawing.Size(1240, 618)
+        Me.gc_main.Size = New System.Drawing.Size(1240, 500)
         Me.gc_main.TabIndex = 6
         Me.gc_main.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gv_main})
         '
