@@ -236,6 +236,20 @@ Public Class ReceivedTests
     End Sub
 
     <Fact>
+    Public Sub DoubleClickingTheGodownListOpensTheListWindowForGodowns()
+        Dim godowns As New Form()
+        ReportContext.ActiveDocument.Instance = godowns
+        Try
+            Using entry As New frmReceivedDetail(), answers As New ModalAnswers()
+                WindowActions.Raise(entry.cmbGodown, "OnDoubleClick", EventArgs.Empty)
+                Assert.Equal({NameOf(Form)}, answers.Shown.ToArray())
+            End Using
+        Finally
+            ReportContext.ActiveDocument.Instance = Nothing
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TheCoverPageBoxTurnsTheCoverPagePanelOnAndOff()
         Using entry As New frmReceivedDetail()
             entry.chkCoverPage.Checked = True
