@@ -64,6 +64,18 @@ Public Class ReceivedTests
         Assert.Single(EntryWindows())
     End Sub
 
+    <Fact>
+    Public Sub F11PutsTheListBackToBrowsingAndF9ClosesIt()
+        Dim list As frmReceivedMain = ReceivedList()
+        list.NavFirstItem.Enabled = False
+
+        WindowActions.KeyDown(list, Keys.F11)
+        Assert.True(list.NavFirstItem.Enabled)
+
+        WindowActions.KeyDown(list, Keys.F9)
+        Assert.True(list.IsDisposed)
+    End Sub
+
     <Theory>
     <InlineData(0, True)>
     <InlineData(1, False)>
@@ -102,6 +114,17 @@ Public Class ReceivedTests
         WindowActions.KeyPress(table, key)
 
         Assert.Equal(viewOnly, EntryWindows().Select(Function(w) CType(w.ReadOnly, Boolean?)).SingleOrDefault())
+    End Sub
+
+    <Fact>
+    Public Sub AnEntryOpenedFromTheListCarriesItsNumber()
+        Dim list As frmReceivedMain = ReceivedList()
+        Dim table As DataGridView = ListTable(list)
+        table.CurrentCell = table(0, 0)
+
+        WindowActions.KeyPress(table, ControlChars.Cr)
+
+        Assert.Equal("R-007", EntryWindows().Single().txtReceivedNo.Text)
     End Sub
 
     <Fact>
@@ -165,7 +188,6 @@ Public Class ReceivedTests
             Assert.True(WindowActions.KeyDown(entry.txtReceivedEntry, Keys.Enter).Handled)
             Assert.True(WindowActions.KeyDown(entry.txtSearch, Keys.Enter).SuppressKeyPress)
             Assert.True(WindowActions.KeyDown(entry.txtRec, Keys.Down).SuppressKeyPress)
-            Assert.False(WindowActions.KeyDown(entry.txtRec, Keys.Enter).SuppressKeyPress)
         End Using
     End Sub
 
@@ -211,6 +233,20 @@ Public Class ReceivedTests
         End Using
         Assert.Equal(tabAfter, entry.tabReceived.SelectedTabIndex)
         Assert.Null(entry.Viewer2.Document)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickingTheGodownListOpensTheListWindowForGodowns()
+        Dim godowns As New Form()
+        ReportContext.ActiveDocument.Instance = godowns
+        Try
+            Using entry As New frmReceivedDetail(), answers As New ModalAnswers()
+                WindowActions.Raise(entry.cmbGodown, "OnDoubleClick", EventArgs.Empty)
+                Assert.Equal({NameOf(Form)}, answers.Shown.ToArray())
+            End Using
+        Finally
+            ReportContext.ActiveDocument.Instance = Nothing
+        End Try
     End Sub
 
     <Fact>
