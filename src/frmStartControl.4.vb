@@ -105,5 +105,15 @@ Partial Public Class frmStartControl
         table.Width = owner.ClientSize.Width
     End Sub
 
+    ''' <summary>
+    ''' The stock tile opens the stock window inside the main window, as the quotation tile does.
+    ''' </summary>
+    Private Sub OpenStock(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tileStockManagement.Click
+        Dim obj As frmStockMain = frmStockMain
+        obj.MdiParent = frmMain
+        obj.Dock = DockStyle.Fill
+        obj.Show()
+    End Sub
+
 #End Region
 End Class

@@ -29,10 +29,10 @@ Public Class StockTests
 
     Private Function StockWindow() As frmStockMain
         Dim main As frmMain = WindowActions.ShownMain(_path)
-        Dim stock As frmStockMain = Global.BelriRia.My.MyProject.Forms.frmStockMain
-        stock.MdiParent = main
-        stock.Dock = DockStyle.Fill
-        stock.Show()
+        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
+        WindowActions.ClickTile("STOCK MGT")
+        Dim stock As frmStockMain = Application.OpenForms.OfType(Of frmStockMain)().Single()
+        Assert.Same(main, stock.MdiParent)
         Return stock
     End Function
 
