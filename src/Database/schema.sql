@@ -46,3 +46,8 @@ CREATE TABLE tbItemxClient (ITCL_ITMID INTEGER, ITCL_CLTID INTEGER, ITCL_Default
 -- The invoice bill tables that the main window's upgrade checks for (QC's scripts).
 CREATE TABLE InvBill (Id INTEGER PRIMARY KEY, Num INTEGER, NumberBill VARCHAR(50), BillDate DATETIME, AmountTotal DOUBLE, [Currency] VARCHAR(10));
 CREATE TABLE InvBillDetail (Id INTEGER PRIMARY KEY, NumberBill VARCHAR(50), itemcd VARCHAR(50), description VARCHAR(255), billdate DATETIME, duedate DATETIME, paiddate DATETIME, ispaid BIT, billamt DOUBLE, paidamt DOUBLE, balamt DOUBLE, selected BIT);
+
+-- frmInvoiceDetail's save: the invoice header and its lines, named after the window's own boxes
+-- and grid columns (the program's own invoice table names are hidden).
+CREATE TABLE Invoice (InvoiceID INTEGER PRIMARY KEY, InvoiceNo VARCHAR(50), InvoiceDate DATETIME, CustomerName VARCHAR(255), Address VARCHAR(255), NetTotal DOUBLE, Discount DOUBLE, VatRate DOUBLE, Vat DOUBLE, RoundOff DOUBLE, GrandTotal DOUBLE, Remarks VARCHAR(255), BatchType INTEGER, ParentID INTEGER);
+CREATE TABLE InvoiceDetail (InvoiceID INTEGER, SrNo INTEGER, ProductName VARCHAR(255), Description VARCHAR(255), Narration VARCHAR(255), MRP DOUBLE, Price DOUBLE, TaxCode VARCHAR(50), Qty DOUBLE, Pcs DOUBLE, DiscPer DOUBLE, TaxVal DOUBLE, TaxAmt DOUBLE, Amount DOUBLE, hsn VARCHAR(50), IsFreeItem BIT);
