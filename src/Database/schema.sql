@@ -51,3 +51,9 @@ CREATE TABLE InvBillDetail (Id INTEGER PRIMARY KEY, NumberBill VARCHAR(50), item
 -- and grid columns (the program's own invoice table names are hidden).
 CREATE TABLE Invoice (InvoiceID INTEGER PRIMARY KEY, InvoiceNo VARCHAR(50), InvoiceDate DATETIME, CustomerName VARCHAR(255), Address VARCHAR(255), NetTotal DOUBLE, Discount DOUBLE, VatRate DOUBLE, Vat DOUBLE, RoundOff DOUBLE, GrandTotal DOUBLE, Remarks VARCHAR(255), BatchType INTEGER, ParentID INTEGER);
 CREATE TABLE InvoiceDetail (InvoiceID INTEGER, SrNo INTEGER, ProductName VARCHAR(255), Description VARCHAR(255), Narration VARCHAR(255), MRP DOUBLE, Price DOUBLE, TaxCode VARCHAR(50), Qty DOUBLE, Pcs DOUBLE, DiscPer DOUBLE, TaxVal DOUBLE, TaxAmt DOUBLE, Amount DOUBLE, hsn VARCHAR(50), IsFreeItem BIT);
+
+-- frmInvoiceData's invoice list (its plain SQL's invoices, partners, currencies and document types).
+CREATE TABLE TBLINVOICES (ID INTEGER PRIMARY KEY, Barcode VARCHAR(50), PaymentTermDays INTEGER, InvoiceNumber VARCHAR(50), ClientName VARCHAR(255), VoidReference VARCHAR(50), InvoiceDate DATETIME, DueDate DATETIME, InvoiceTotal DOUBLE, CurrentSums DOUBLE, BusinessPartnerID INTEGER, FiscalPeriodID INTEGER, IsClosed BIT, IsVoid BIT, CurrencyID INTEGER, DocumentTypeID INTEGER, DocTypeID VARCHAR(50));
+CREATE TABLE TBLBUSINESSPARTNER (ID INTEGER PRIMARY KEY, CreditLimit DOUBLE, CompanyName VARCHAR(255));
+CREATE TABLE CURRENCIES (ID INTEGER PRIMARY KEY, CurrencyShortName VARCHAR(10));
+CREATE TABLE TAXDOCUMENTS (ID INTEGER PRIMARY KEY, DocumentDescription VARCHAR(255));
