@@ -17,7 +17,7 @@ Partial Public Class frmCashMain
     ''' one. It may stop before any work (grid check, quiet mode or a declined confirmation for a
     ''' large selection).
     ''' </summary>
-    Private Sub ProcessCashPayment(sender As Object, e As EventArgs)
+    Private Sub ProcessCashPayment(sender As Object, e As EventArgs) Handles itemDeleteSelect.Click
         Dim recordId As Long
         Dim SM As Long
         Dim rowHandle As Integer

@@ -11,7 +11,7 @@ Partial Public Class frmCashMain
     ''' Loads bills whose PBillDate lies between the two pickers, both ends inclusive, for the
     ''' current browse flag, ordered by bill number. Any exception ends up in the message box.
     ''' </summary>
-    Sub SearchByDate()
+    Sub SearchByDate() Handles btnSearchDate.Click
         Dim num As Long
         DatabaseModule.SqlText = "SELECT * FROM PartyMst with(nolock) Inner Join BillMst with(nolock) ON BillMst.ACID = PartyMst.ACID WHERE BILLMST.SBillCreate = " & CStr(RecordStore.Product.PBrowseFlag) & " AND BillMst.PBillDate >= '" & StringDateHelpers.FormatDateLong(dtpFromDate.Value) & "' AND BillMst.PBillDate <= '" & StringDateHelpers.FormatDateLong(dtpToDate.Value) & "' ORDER BY BillMst.PBillNO"
         Try

@@ -35,7 +35,7 @@ Partial Public Class frmCashMain
         Dim thirdGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
     End Sub
 
-    Private Sub HandleFormShown(sender As Object, e As EventArgs)
+    Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles btnClose.Click
         FormCloser.Invoke(Me)
     End Sub
 
@@ -62,7 +62,7 @@ Partial Public Class frmCashMain
     Private Sub HandleIdleEvent(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub InitializeCashSession(sender As Object, e As EventArgs)
+    Private Sub InitializeCashSession(sender As Object, e As EventArgs) Handles itemAdd.Click
         If AppFlags.IsQuietMode Then
             ' The query text goes through the shared DatabaseModule.SqlText, which the next call
             ' reads, so it must be assigned first.
@@ -80,7 +80,7 @@ Partial Public Class frmCashMain
         ShowCashDetail()
     End Sub
 
-    Private Sub SaveAndClose(sender As Object, e As EventArgs)
+    Private Sub SaveAndClose(sender As Object, e As EventArgs) Handles btnRefresh.Click
         Try
             ' Each branch pairs a loader with its own column setup and layout call; keep them
             ' together, and keep this block in step with the identical one in
@@ -99,7 +99,7 @@ Partial Public Class frmCashMain
         End Try
     End Sub
 
-    Private Sub LoadCashData(sender As Object, e As EventArgs)
+    Private Sub LoadCashData(sender As Object, e As EventArgs) Handles itemEdit.Click
         If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
         Else
             Try
@@ -160,7 +160,7 @@ Partial Public Class frmCashMain
         End If
     End Sub
 
-    Private Sub RefreshAndSaveCash(sender As Object, e As EventArgs)
+    Private Sub RefreshAndSaveCash(sender As Object, e As EventArgs) Handles itemSave.Click
         GridRefresher.Invoke(grvGrupoProduct)
         CostCenters.Invoke(QuantityRounder.Invoke(grvGrupoProduct))
         ' This always loads the cash items path, whatever the state of chkGroup.

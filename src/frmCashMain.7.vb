@@ -7,7 +7,7 @@ Imports Support
 Partial Public Class frmCashMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnCalculateSummaryClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCalculateSummaryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowTotalsInformationSort.Click
         Dim rst As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
         Dim firstItem, secondItem As GridGroupSummaryItem
         Dim bFlag As Boolean = (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(15688))
@@ -45,13 +45,13 @@ Partial Public Class frmCashMain
         End If
     End Sub
 
-    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSort.Click
         GridBinder.Invoke(grdLoadBook, BuildCashTable())
         ConfigureGridColumns()
         FormUpdater.Invoke(Me)
     End Sub
 
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles itemDelete.Click
         Dim sCloseDate As String
         Dim nSqlId As Long
         Dim cd As Byte
@@ -132,7 +132,7 @@ Partial Public Class frmCashMain
         End If
     End Sub
 
-    Private Sub OnResetClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnResetClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowGroupingSort.Click
         Dim rst As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
 
         ' Reloading happens only when the database check does not match; otherwise the prompt

@@ -9,7 +9,7 @@ Partial Public Class frmCashMain
     ''' Exports the report grid to an Excel file and opens it. Any failure inside the Try, including
     ''' the open, is reported in a message box.
     ''' </summary>
-    Private Sub ExportAndOpenDocument(sender As Object, e As EventArgs)
+    Private Sub ExportAndOpenDocument(sender As Object, e As EventArgs) Handles itemExportXLS.Click
         If RepGridView.RowCount = ResourceReader.ReadInt32(16128) Then
             Exit Sub
         End If
@@ -53,7 +53,7 @@ Partial Public Class frmCashMain
         btnSaveSXLS.Enabled = True
     End Sub
 
-    Private Sub ExportPrintableAndOpen(sender As Object, e As EventArgs)
+    Private Sub ExportPrintableAndOpen(sender As Object, e As EventArgs) Handles itemPrint.Click, btnPrint.Click
         If RepGridView.RowCount = ResourceReader.ReadInt32(16172) Then
             Exit Sub
         End If
@@ -88,6 +88,19 @@ Partial Public Class frmCashMain
         End Select
 
         btnSaveSXLS.Enabled = True
+    End Sub
+
+    ''' <summary>The tool bar's first, previous, next and last buttons move the list's focused row.</summary>
+    Private Sub MoveRecord(sender As Object, e As EventArgs) Handles btnFirst.Click, btnPrevious.Click, btnNext.Click, btnLast.Click
+        If sender Is btnFirst Then
+            GrdList.MoveFirst()
+        ElseIf sender Is btnPrevious Then
+            GrdList.MovePrev()
+        ElseIf sender Is btnNext Then
+            GrdList.MoveNext()
+        Else
+            GrdList.FocusedRowHandle = GrdList.RowCount - 1
+        End If
     End Sub
 
     Private Sub DoNothing(sender As Object, e As EventArgs)

@@ -61,6 +61,14 @@ Partial Class frmCashMain
         Me.txtTotalAmount = New System.Windows.Forms.TextBox()
         Me.btnSaveSXLS = New System.Windows.Forms.Button()
         Me.LabelX1 = New DevComponents.DotNetBar.LabelX()
+        Me.itemAdd = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemEdit = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemDelete = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemDeleteSelect = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemSave = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemPrint = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnRefresh = New System.Windows.Forms.Button()
         Me.Mtb_Main.SuspendLayout()
         Me.GB_Main.SuspendLayout()
         Me.StatusPanel.SuspendLayout()
@@ -81,7 +89,7 @@ Partial Class frmCashMain
         Me.Mtb_Main.Expanded = True
         Me.Mtb_Main.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Mtb_Main.ForeColor = System.Drawing.Color.Black
-        Me.Mtb_Main.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnCancel, Me.btnSeparator2, Me.btnSeparator, Me.btnClose, Me.btnFirst, Me.btnPrevious, Me.btnNext, Me.btnRibbonTabGroupSortFilter, Me.btnPrint, Me.btnDocuments, Me.btnOptions, Me.btnLast})
+        Me.Mtb_Main.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnCancel, Me.btnSeparator2, Me.btnSeparator, Me.itemAdd, Me.itemEdit, Me.itemDelete, Me.itemDeleteSelect, Me.itemSave, Me.itemExportXLS, Me.itemPrint, Me.btnClose, Me.btnFirst, Me.btnPrevious, Me.btnNext, Me.btnRibbonTabGroupSortFilter, Me.btnPrint, Me.btnDocuments, Me.btnOptions, Me.btnLast})
         Me.Mtb_Main.Location = New System.Drawing.Point(0, 0)
         Me.Mtb_Main.Name = "Mtb_Main"
         Me.Mtb_Main.Size = New System.Drawing.Size(1193, 77)
@@ -129,6 +137,55 @@ Partial Class frmCashMain
         Me.btnSeparator.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnSeparator.Name = "btnSeparator"
         Me.btnSeparator.Text = "btnSeparator"
+        '
+        'itemAdd
+        '
+        Me.itemAdd.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.itemAdd.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.itemAdd.Name = "itemAdd"
+        Me.itemAdd.Text = "itemAdd"
+        '
+        'itemEdit
+        '
+        Me.itemEdit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.itemEdit.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.itemEdit.Name = "itemEdit"
+        Me.itemEdit.Text = "itemEdit"
+        '
+        'itemDelete
+        '
+        Me.itemDelete.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.itemDelete.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.itemDelete.Name = "itemDelete"
+        Me.itemDelete.Text = "itemDelete"
+        '
+        'itemDeleteSelect
+        '
+        Me.itemDeleteSelect.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.itemDeleteSelect.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.itemDeleteSelect.Name = "itemDeleteSelect"
+        Me.itemDeleteSelect.Text = "itemDeleteSelect"
+        '
+        'itemSave
+        '
+        Me.itemSave.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.itemSave.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.itemSave.Name = "itemSave"
+        Me.itemSave.Text = "itemSave"
+        '
+        'itemExportXLS
+        '
+        Me.itemExportXLS.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.itemExportXLS.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.itemExportXLS.Name = "itemExportXLS"
+        Me.itemExportXLS.Text = "itemExportXLS"
+        '
+        'itemPrint
+        '
+        Me.itemPrint.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.itemPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.itemPrint.Name = "itemPrint"
+        Me.itemPrint.Text = "itemPrint"
         '
         'btnClose
         '
@@ -486,6 +543,7 @@ Partial Class frmCashMain
         Me.StatusPanel.Controls.Add(Me.txtTotalAmount)
         Me.StatusPanel.Controls.Add(Me.btnSaveSXLS)
         Me.StatusPanel.Controls.Add(Me.LabelX1)
+        Me.StatusPanel.Controls.Add(Me.btnRefresh)
         Me.StatusPanel.Name = "StatusPanel"
         Me.StatusPanel.TabIndex = 30000
         '
@@ -605,6 +663,13 @@ Partial Class frmCashMain
         Me.btnSaveSXLS.Name = "btnSaveSXLS"
         Me.btnSaveSXLS.TabIndex = 30018
         '
+        'btnRefresh
+        '
+        Me.btnRefresh.Size = New System.Drawing.Size(100, 22)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.TabIndex = 30020
+        Me.btnRefresh.Text = "btnRefresh"
+        '
         'LabelX1
         '
         Me.LabelX1.AutoSize = True
@@ -630,6 +695,10 @@ Partial Class frmCashMain
         'The cash window reads the list's grid view under this name
         '
         Me.GridView1 = Me.GrdList
+        '
+        'The date search button is the date box's OK button
+        '
+        Me.btnSearchDate = Me.btnSelectDate
         Me.Mtb_Main.ResumeLayout(False)
         Me.StatusPanel.ResumeLayout(False)
         Me.StatusPanel.PerformLayout()

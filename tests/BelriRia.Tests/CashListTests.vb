@@ -1,0 +1,66 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Support
+
+''' <summary>
+''' The cash list as the main window's menu opens it: its tool bar's items and buttons.
+''' </summary>
+Public Class CashListTests
+    Implements IDisposable
+
+    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _db As New clsDataBase()
+    Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+    Private ReadOnly _quiet As Boolean = AppFlags.IsQuietMode
+
+    Public Sub New()
+        DatabaseModule.OpenConnection(_path)
+        AddHandler Application.ThreadException, _onError
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        WindowActions.CloseAll()
+        AppFlags.IsQuietMode = _quiet
+        RemoveHandler Application.ThreadException, _onError
+        DatabaseModule.Connection.Close()
+        File.Delete(_path)
+    End Sub
+
+    Private Function CashList() As frmCashMain
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar6, main.itemCash)
+        Return Application.OpenForms.OfType(Of frmCashMain)().Single()
+    End Function
+
+    <Fact>
+    Public Sub AddOpensTheCashSaleWindow()
+        AppFlags.IsQuietMode = False
+        Dim list As frmCashMain = CashList()
+        ' The new sale's name suggestions run the window's hidden query, whose error box is answered.
+        Using New ModalAnswers()
+            WindowActions.Click(list.Mtb_Main, list.itemAdd)
+        End Using
+        Assert.Single(Application.OpenForms.OfType(Of frmCashDetail)())
+    End Sub
+
+    <Fact>
+    Public Sub TheToolBarMovesThroughTheListAndCloses()
+        Dim list As frmCashMain = CashList()
+        Dim sales As New DataTable()
+        sales.Columns.Add("Id", GetType(Integer))
+        For i As Integer = 1 To 3
+            sales.Rows.Add(i)
+        Next
+        list.GrdData.DataSource = sales
+
+        WindowActions.Click(list.Mtb_Main, list.btnLast)
+        Assert.Equal(2, list.GrdList.FocusedRowHandle)
+        WindowActions.Click(list.Mtb_Main, list.btnPrevious)
+        Assert.Equal(1, list.GrdList.FocusedRowHandle)
+        WindowActions.Click(list.Mtb_Main, list.btnFirst)
+        Assert.Equal(0, list.GrdList.FocusedRowHandle)
+
+        WindowActions.Click(list.Mtb_Main, list.btnClose)
+        Assert.Empty(Application.OpenForms.OfType(Of frmCashMain)())
+    End Sub
+End Class
