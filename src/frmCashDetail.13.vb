@@ -157,13 +157,13 @@ Partial Public Class frmCashDetail
         If (txtQuantity.Text = "") OrElse CDbl(txtQuantity.Text) = 0.0 Then txtQuantity.Text = CStr(1)
     End Sub
 
-    Private Sub HandleRecalculateClick(sender As Object, e As EventArgs)
+    Private Sub HandleRecalculateClick(sender As Object, e As EventArgs) Handles RecalculateButton.Click
         ' The recalculation runs whether or not the quantity was replaced.
         If SlotHolder106.InvokeShared(Holder045.Invoke(txtQuantity), "", ResourceReader.ReadInt32(13092) <> 0) = ResourceReader.ReadInt32(13096) Or EmptyStringCheck.InvokeShared(Holder045.Invoke(txtQuantity)) = ResourceReader.ReadInt32(13100) Then SlotHolder075.Invoke(txtQuantity, StringTable2.GetString(12928))
         CalculateCashDetail()
     End Sub
 
-    Private Sub HandleApplyClick(sender As Object, e As EventArgs)
+    Private Sub HandleApplyClick(sender As Object, e As EventArgs) Handles ApplyButton.Click
         If SlotHolder106.InvokeShared(Holder045.Invoke(txtRateNew), "", ResourceReader.ReadInt32(13104) <> 0) = ResourceReader.ReadInt32(13108) Or EmptyStringCheck.InvokeShared(Holder045.Invoke(txtRateNew)) = ResourceReader.ReadInt32(13112) Then SlotHolder075.Invoke(txtRateNew, StringTable2.GetString(12928))
         CalculateCashDetail()
     End Sub

@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class frmCashDetail
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub HandleAddClick(sender As Object, e As EventArgs)
+    Private Sub HandleAddClick(sender As Object, e As EventArgs) Handles AddButton.Click
         ' The shared field is cleared before the lookup, so a value found in it afterwards was set
         ' while the modal window was open.
         DatabaseModule.UserName = ""

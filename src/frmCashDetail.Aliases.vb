@@ -70,11 +70,17 @@ Partial Public Class frmCashDetail
         End Get
     End Property
 
+    Friend ReadOnly Property OtherTextBox As System.Windows.Forms.TextBox
+        Get
+            Return txtCashDiscountAmount
+        End Get
+    End Property
+
     Private Sub PopulateCashDetail()
         FillCashDetail()
     End Sub
 
-    Private Sub SaveCashDetailClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveCashDetailClick(ByVal sender As Object, ByVal e As EventArgs) Handles ConfirmButton.Click
         BuildCashDetailReport()
     End Sub
 End Class

@@ -116,6 +116,9 @@ Partial Class frmCashDetail
     Friend WithEvents txtCopies As System.Windows.Forms.TextBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents AddButton As System.Windows.Forms.Button
+    Friend WithEvents RecalculateButton As System.Windows.Forms.Button
+    Friend WithEvents ApplyButton As System.Windows.Forms.Button
 
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()>
@@ -185,7 +188,6 @@ Partial Class frmCashDetail
         Me.txtVatAmount = New System.Windows.Forms.TextBox()
         Me.txtNetAmount = New System.Windows.Forms.TextBox()
         Me.txtVatPercent = New System.Windows.Forms.TextBox()
-        Me.ChangeTextBox = New System.Windows.Forms.TextBox()
         Me.dtpCashDate = New System.Windows.Forms.DateTimePicker()
         Me.dtpEntryDate = New System.Windows.Forms.DateTimePicker()
         Me.dtpEntryTime = New System.Windows.Forms.DateTimePicker()
@@ -224,6 +226,13 @@ Partial Class frmCashDetail
         Me.lblNetAmount = New System.Windows.Forms.Label()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.AddButton = New System.Windows.Forms.Button()
+        Me.RecalculateButton = New System.Windows.Forms.Button()
+        Me.ApplyButton = New System.Windows.Forms.Button()
+        Me.SaveButton = New System.Windows.Forms.Button()
+        Me.ConfirmButton = New System.Windows.Forms.Button()
+        Me.PrintButton = New System.Windows.Forms.Button()
+        Me.CancelButton2 = New System.Windows.Forms.Button()
         CType(Me.DetailGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.LayoutPanel.SuspendLayout()
         Me.SuspendLayout()
@@ -304,7 +313,6 @@ Partial Class frmCashDetail
         Me.LayoutPanel.Controls.Add(Me.txtVatAmount)
         Me.LayoutPanel.Controls.Add(Me.txtNetAmount)
         Me.LayoutPanel.Controls.Add(Me.txtVatPercent)
-        Me.LayoutPanel.Controls.Add(Me.ChangeTextBox)
         Me.LayoutPanel.Controls.Add(Me.dtpCashDate)
         Me.LayoutPanel.Controls.Add(Me.dtpEntryDate)
         Me.LayoutPanel.Controls.Add(Me.dtpEntryTime)
@@ -343,6 +351,13 @@ Partial Class frmCashDetail
         Me.LayoutPanel.Controls.Add(Me.lblNetAmount)
         Me.LayoutPanel.Controls.Add(Me.Panel1)
         Me.LayoutPanel.Controls.Add(Me.Panel2)
+        Me.LayoutPanel.Controls.Add(Me.AddButton)
+        Me.LayoutPanel.Controls.Add(Me.RecalculateButton)
+        Me.LayoutPanel.Controls.Add(Me.ApplyButton)
+        Me.LayoutPanel.Controls.Add(Me.SaveButton)
+        Me.LayoutPanel.Controls.Add(Me.ConfirmButton)
+        Me.LayoutPanel.Controls.Add(Me.PrintButton)
+        Me.LayoutPanel.Controls.Add(Me.CancelButton2)
         '
         'txtAccount
         '
@@ -722,12 +737,6 @@ Partial Class frmCashDetail
         Me.txtVatPercent.Name = "txtVatPercent"
         Me.txtVatPercent.TabIndex = 62
         '
-        'ChangeTextBox
-        '
-        Me.ChangeTextBox.Size = New System.Drawing.Size(110, 20)
-        Me.ChangeTextBox.Name = "ChangeTextBox"
-        Me.ChangeTextBox.TabIndex = 63
-        '
         'dtpCashDate
         '
         Me.dtpCashDate.Size = New System.Drawing.Size(110, 20)
@@ -978,12 +987,59 @@ Partial Class frmCashDetail
         Me.Panel2.Name = "Panel2"
         Me.Panel2.TabIndex = 101
         '
+        'AddButton
+        '
+        Me.AddButton.Name = "AddButton"
+        Me.AddButton.TabIndex = 102
+        Me.AddButton.Text = "AddButton"
+        '
+        'RecalculateButton
+        '
+        Me.RecalculateButton.Name = "RecalculateButton"
+        Me.RecalculateButton.TabIndex = 103
+        Me.RecalculateButton.Text = "RecalculateButton"
+        '
+        'ApplyButton
+        '
+        Me.ApplyButton.Name = "ApplyButton"
+        Me.ApplyButton.TabIndex = 104
+        Me.ApplyButton.Text = "ApplyButton"
+        '
+        'SaveButton
+        '
+        Me.SaveButton.Name = "SaveButton"
+        Me.SaveButton.TabIndex = 105
+        Me.SaveButton.Text = "SaveButton"
+        '
+        'ConfirmButton
+        '
+        Me.ConfirmButton.Name = "ConfirmButton"
+        Me.ConfirmButton.TabIndex = 106
+        Me.ConfirmButton.Text = "ConfirmButton"
+        '
+        'PrintButton
+        '
+        Me.PrintButton.Name = "PrintButton"
+        Me.PrintButton.TabIndex = 107
+        Me.PrintButton.Text = "PrintButton"
+        '
+        'CancelButton2
+        '
+        Me.CancelButton2.Name = "CancelButton2"
+        Me.CancelButton2.TabIndex = 108
+        Me.CancelButton2.Text = "CancelButton2"
+        '
         'frmCashDetail
         '
         Me.ClientSize = New System.Drawing.Size(1000, 760)
         Me.Controls.Add(Me.DetailGrid)
         Me.Controls.Add(Me.LayoutPanel)
         Me.Name = "frmCashDetail"
+        '
+        'The tender window and the slips read the net total and the two discounts under these names
+        '
+        Me.ChangeTextBox = Me.txtNetAmount
+        Me.ReferenceTextBox2 = Me.txtDiscountAmount
         CType(Me.DetailGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.LayoutPanel.ResumeLayout(False)
         Me.LayoutPanel.PerformLayout()

@@ -58,6 +58,9 @@ Partial Public Class frmCashDetail
             ' conversion throws.
             _savedId = CLng(CStr(frmcshmain.GridView1.GetRowCellValue(frmcshmain.GridView1.FocusedRowHandle, frmcshmain.GridView1.Columns(0))))
             frmcshmain = Nothing
+            ' The sale picked in the list is shown with its lines and its totals.
+            Call RecordToScreen()
+            Call FillCashDetailWithTotal()
             Me.BringToFront()
         End If
         ' Option 1 is set before ConfigureAutoComplete because the suggestion query is chosen by

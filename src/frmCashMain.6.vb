@@ -48,14 +48,14 @@ Partial Public Class frmCashMain
         If ReminderQueue.InvokeStatic().OfType(Of frmCashDetail)().Any() Then
             Dim detail As frmCashDetail = ReportContext.ActiveDocument.CashDetail
             ServiceChargeHolder.Invoke(detail, ResourceReader.ReadInt32(15512) <> 0)
-            detail = CashDetailFormHolder.Form
+            CashDetailFormHolder.Form = detail
         Else
             Dim frm As frmCashDetail = ReportContext.ActiveDocument.CashDetail
             AboutBox.Invoke(frm, ReportContext.ActiveDocument.MainWindow)
             ServiceChargeHolder.Invoke(frm, ResourceReader.ReadInt32(15516) <> 0)
             TerminalLock.Invoke(frm, ResourceReader.ReadInt32(15520))
             HotelHolder.Invoke(frm)
-            frm = CashDetailFormHolder.Form
+            CashDetailFormHolder.Form = frm
         End If
     End Sub
 

@@ -36,6 +36,7 @@ Public Class frmCheckBill
         ' Start in the canceled state, so closing by F5, the close button or the title bar reports
         ' no save. Only the three save handlers reverse these flags.
         DatabaseModule.IsCanceled = True
+        AppFlags.IsPrintRequested = False
 
         Me.CashTextBox.Clear()
         Me.NetTotalTextBox.Clear()
@@ -97,6 +98,8 @@ Public Class frmCheckBill
         Else
             AppFlags.CashAmount = CDbl(Me.CashTextBox.Text)
             AppFlags.ChangeAmount = CDbl(Me.ChangeTextBox.Text)
+            AppFlags.IsPrintRequested = True
+            AppFlags.SlipMode = True
             DatabaseModule.IsRunning = True
             DatabaseModule.IsCanceled = False
             AppFlags.IsSaved = True
@@ -144,6 +147,8 @@ Public Class frmCheckBill
         Else
             AppFlags.CashAmount = CDbl(Me.CashTextBox.Text)
             AppFlags.ChangeAmount = CDbl(Me.ChangeTextBox.Text)
+            AppFlags.IsPrintRequested = True
+            AppFlags.SlipMode = False
             DatabaseModule.IsRunning = True
             DatabaseModule.IsCanceled = False
             AppFlags.IsSaved = True

@@ -8,7 +8,7 @@ Partial Public Class frmPrintSlip
     ''' or prints the slip or the A4 receipt. Any exception is shown to the user; the form is never
     ''' closed from the catch.
     ''' </summary>
-    Private Sub PrintButton_Click(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub PrintButton_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
         BuildSlipPrintData()
         BuildPrintToolbar()
         ' Replace removes every occurrence, and Trim drops the spaces left at either end.

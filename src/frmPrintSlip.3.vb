@@ -21,7 +21,7 @@ Partial Public Class frmPrintSlip
         End With
     End Sub
 
-    Private Sub PreviewCashReceipt(sender As Object, e As EventArgs)
+    Private Sub PreviewCashReceipt(sender As Object, e As EventArgs) Handles ReceiptButton.Click
         ' The original and copy previews use the same report class and differ only in the values
         ' read here and for zoom.
         AppFlags.DefaultPrinter = ResourceReader.ReadInt32(86628)
@@ -31,7 +31,7 @@ Partial Public Class frmPrintSlip
         AxViewer1.Document = newReport.Document
     End Sub
 
-    Private Sub PreviewCashReceiptCopy(sender As Object, e As EventArgs)
+    Private Sub PreviewCashReceiptCopy(sender As Object, e As EventArgs) Handles ReceiptCopyButton.Click
         AppFlags.DefaultPrinter = ResourceReader.ReadInt32(86636)
         Dim newReport As arCashReceiptTaxA4 = New arCashReceiptTaxA4()
         newReport.Run()

@@ -32,6 +32,10 @@ Partial Class frmPrintSlip
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPrintSlip))
         Me.Viewer = New DataDynamics.ActiveReports.Viewer.Viewer()
+        Me.ButtonPanel = New System.Windows.Forms.FlowLayoutPanel()
+        Me.PrintButton = New System.Windows.Forms.Button()
+        Me.ReceiptButton = New System.Windows.Forms.Button()
+        Me.ReceiptCopyButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Viewer
@@ -54,6 +58,33 @@ Partial Class frmPrintSlip
         Me.Viewer.TabTitleLength = 35
         Me.Viewer.Toolbar.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
+        'ButtonPanel
+        '
+        Me.ButtonPanel.AutoSize = True
+        Me.ButtonPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.ButtonPanel.Controls.Add(Me.PrintButton)
+        Me.ButtonPanel.Controls.Add(Me.ReceiptButton)
+        Me.ButtonPanel.Controls.Add(Me.ReceiptCopyButton)
+        Me.ButtonPanel.Name = "ButtonPanel"
+        '
+        'PrintButton
+        '
+        Me.PrintButton.AutoSize = True
+        Me.PrintButton.Name = "PrintButton"
+        Me.PrintButton.Text = "PrintButton"
+        '
+        'ReceiptButton
+        '
+        Me.ReceiptButton.AutoSize = True
+        Me.ReceiptButton.Name = "ReceiptButton"
+        Me.ReceiptButton.Text = "ReceiptButton"
+        '
+        'ReceiptCopyButton
+        '
+        Me.ReceiptCopyButton.AutoSize = True
+        Me.ReceiptCopyButton.Name = "ReceiptCopyButton"
+        Me.ReceiptCopyButton.Text = "ReceiptCopyButton"
+        '
         'frmPrintSlip
         '
         Me.Appearance.Options.UseFont = True
@@ -61,6 +92,7 @@ Partial Class frmPrintSlip
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(792, 574)
         Me.Controls.Add(Me.Viewer)
+        Me.Controls.Add(Me.ButtonPanel)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
@@ -73,6 +105,10 @@ Partial Class frmPrintSlip
 
     End Sub
     Friend WithEvents Viewer As DataDynamics.ActiveReports.Viewer.Viewer
+    Friend WithEvents ButtonPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents PrintButton As System.Windows.Forms.Button
+    Friend WithEvents ReceiptButton As System.Windows.Forms.Button
+    Friend WithEvents ReceiptCopyButton As System.Windows.Forms.Button
 
     Private Overloads Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Closing releases the viewer and its document at once.
