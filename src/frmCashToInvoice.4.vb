@@ -66,7 +66,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub RefreshView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub RefreshView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, MyBase.Load
         ' Columns and summaries are set after binding, so they apply to the newly bound table.
         Support.GridBinder.Invoke(Splits, BuildInvoiceTable(Support.ConstantTable.ReadInt32(18460) <> 0, Support.ConstantTable.ReadInt32(18464)))
         ConfigureGridColumns()

@@ -16,7 +16,7 @@ Imports Support
 Partial Public Class frmCashToInvoice
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub LoadCashToInvoiceGrid(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub LoadCashToInvoiceGrid(ByVal sender As Object, ByVal e As EventArgs)
         Dim ReqtSql As Long
         Dim Req As String
         Dim GridIView As GridView

@@ -56,9 +56,12 @@ Partial Public Class frmCashToInvoice
     End Sub
 
     ''' <summary>
-    ''' Shows the footer, where the column summaries appear.
+    ''' Shows the footer with the column summaries of the cash bills listed: how many bills (under
+    ''' their number) and the total of their amounts.
     ''' </summary>
     Private Sub ConfigureGridSummaries()
         SplitsView.OptionsView.ShowFooter = True
+        SplitsView.Columns(StringTable2.GetString(17092)).SummaryItem.SetSummary(DevExpress.Data.SummaryItemType.Count, StringTable2.GetString(30170))
+        SplitsView.Columns(StringTable2.GetString(27584)).SummaryItem.SetSummary(DevExpress.Data.SummaryItemType.Sum, StringTable2.GetString(31930))
     End Sub
 End Class
