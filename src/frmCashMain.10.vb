@@ -90,6 +90,14 @@ Partial Public Class frmCashMain
     End Function
 
     ''' <summary>
+    ''' Lists the open cash sales orders that a double-click opens: those of the store and period, or
+    ''' of every store and date while the all-dates box is checked.
+    ''' </summary>
+    Private Sub ShowSalesOrders(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnItemShowAll.Click
+        GridBinder.Invoke(CTRLGridCashSales, GetSales_Orders(If(CHK_AllDate.Checked, CByte(1), CByte(0))))
+    End Sub
+
+    ''' <summary>
     ''' The Priority column's text for an order: the amount already paid on it.
     ''' </summary>
     Private Function GetPriority(ByVal paidAmount As Double) As String

@@ -89,7 +89,7 @@ Partial Public Class frmCashMain
     ''' Existing grouping and group summaries are cleared first, so repeated calls do not stack
     ''' summaries.
     ''' </summary>
-    Public Sub GroupAllData()
+    Public Sub GroupAllData() Handles btnItemGroupDateInvoice.Click
         grdvGrid1.ClearGrouping()
         grdvGrid1.GroupSummary.Clear()
 

@@ -136,8 +136,12 @@ Partial Public Class frmCashMain
         End Get
     End Property
 
+    ''' <summary>
+    ''' The columns of the grouped view: the cash grid's columns, then its product group totals.
+    ''' </summary>
     Private Sub ConfigureGridColumns()
         ConfigureCashGrid()
+        GroupAllDataProduct()
     End Sub
 
     Private Sub ConfigureGridColumns2()

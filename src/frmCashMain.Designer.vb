@@ -68,6 +68,8 @@ Partial Class frmCashMain
         Me.itemSave = New DevComponents.DotNetBar.ButtonItem()
         Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
         Me.itemPrint = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnItemShowAll = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnItemGroupDateInvoice = New DevComponents.DotNetBar.ButtonItem()
         Me.btnRefresh = New System.Windows.Forms.Button()
         Me.Mtb_Main.SuspendLayout()
         Me.GB_Main.SuspendLayout()
@@ -89,7 +91,7 @@ Partial Class frmCashMain
         Me.Mtb_Main.Expanded = True
         Me.Mtb_Main.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Mtb_Main.ForeColor = System.Drawing.Color.Black
-        Me.Mtb_Main.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnCancel, Me.btnSeparator2, Me.btnSeparator, Me.itemAdd, Me.itemEdit, Me.itemDelete, Me.itemDeleteSelect, Me.itemSave, Me.itemExportXLS, Me.itemPrint, Me.btnClose, Me.btnFirst, Me.btnPrevious, Me.btnNext, Me.btnRibbonTabGroupSortFilter, Me.btnPrint, Me.btnDocuments, Me.btnOptions, Me.btnLast})
+        Me.Mtb_Main.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnCancel, Me.btnSeparator2, Me.btnSeparator, Me.itemAdd, Me.itemEdit, Me.itemDelete, Me.itemDeleteSelect, Me.itemSave, Me.itemExportXLS, Me.itemPrint, Me.btnItemShowAll, Me.btnItemGroupDateInvoice, Me.btnClose, Me.btnFirst, Me.btnPrevious, Me.btnNext, Me.btnRibbonTabGroupSortFilter, Me.btnPrint, Me.btnDocuments, Me.btnOptions, Me.btnLast})
         Me.Mtb_Main.Location = New System.Drawing.Point(0, 0)
         Me.Mtb_Main.Name = "Mtb_Main"
         Me.Mtb_Main.Size = New System.Drawing.Size(1193, 77)
@@ -186,6 +188,20 @@ Partial Class frmCashMain
         Me.itemPrint.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.itemPrint.Name = "itemPrint"
         Me.itemPrint.Text = "itemPrint"
+        '
+        'btnItemShowAll
+        '
+        Me.btnItemShowAll.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnItemShowAll.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.btnItemShowAll.Name = "btnItemShowAll"
+        Me.btnItemShowAll.Text = "btnItemShowAll"
+        '
+        'btnItemGroupDateInvoice
+        '
+        Me.btnItemGroupDateInvoice.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnItemGroupDateInvoice.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
+        Me.btnItemGroupDateInvoice.Name = "btnItemGroupDateInvoice"
+        Me.btnItemGroupDateInvoice.Text = "btnItemGroupDateInvoice"
         '
         'btnClose
         '

@@ -44,6 +44,22 @@ Public Class CashListTests
     End Sub
 
     <Fact>
+    Public Sub ShowAllListsTheOpenSalesOrdersOfEveryDateWhileAllDatesIsChecked()
+        _db.DoSQL("CREATE TABLE REAL_View_Employees (EmployeeID INTEGER, EmployeeNAME TEXT)")
+        _db.DoSQL("CREATE TABLE REAL_SalesOrders (SALESORDER_OrderID INTEGER, SALESORDER_OrderNumber INTEGER, SALESORDER_CustomerName TEXT, SALESORDER_MadeByUserID INTEGER, SALESORDER_OrderDate TEXT, SALESORDER_DeliveryDate TEXT, SALESORDER_DueDate TEXT, SALESORDER_PaidAmount REAL, SALESORDER_NetAmount REAL, SALESORDER_BaysID INTEGER, SALESORDER_StoreID TEXT)")
+        _db.DoSQL("INSERT INTO REAL_View_Employees VALUES (7, 'Ann')")
+        _db.DoSQL("INSERT INTO REAL_SalesOrders VALUES (1, 101, 'Open', 7, '2020-01-02', '2020-01-03', '2020-01-04', 10, 50, 0, 'X')")
+        _db.DoSQL("INSERT INTO REAL_SalesOrders VALUES (2, 102, 'Paid', 7, '2020-01-02', '2020-01-03', '2020-01-04', 50, 50, 0, 'X')")
+        Dim list As frmCashMain = CashList()
+        list.CHK_AllDate.Checked = True
+
+        WindowActions.Click(list.Mtb_Main, list.btnItemShowAll)
+
+        Assert.Equal(1, list.GrdList.RowCount)
+        Assert.Equal(1, CInt(list.GrdList.GetRowCellValue(0, "OrderID")))
+    End Sub
+
+    <Fact>
     Public Sub TheToolBarMovesThroughTheListAndCloses()
         Dim list As frmCashMain = CashList()
         Dim sales As New DataTable()
