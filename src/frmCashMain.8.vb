@@ -42,7 +42,7 @@ Partial Public Class frmCashMain
         _cashTable = ExecSQLReturnDT(DatabaseModule.SqlText)
         Return _cashTable
     End Function
-    Private Sub OnConfirmClick(sender As Object, e As EventArgs)
+    Private Sub OnConfirmClick(sender As Object, e As EventArgs) Handles btnCancel.Click
         Dim iResult = MessageBox.Show("Are you sure to Exit?", "Exit", _
                             MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' In preview mode the prompt still shows, but neither answer changes the bill.
@@ -53,8 +53,9 @@ Partial Public Class frmCashMain
             ' Only rows still marked Pack are reset; they go back to Save with zero packed
             ' quantity, so the rebuilt list counts them at 0.
             ExecSQLText("UPDATE tblSales SET Status='Save',PackedQuantity=0 WHERE Pack=" & KeyFields.PackKey & " AND Status='Pack' AND BillNumberFull=" & CReplaceText(CLng(txtBillNumber2.Tag)))
-            ' Refreshes _cashTable after the reset; the returned table is not used here.
-            BuildCashTable()
+            ' Refreshes _cashTable after the reset; the returned table is not used here. The
+            ' argument picks this piece's packed-items list, not the dated cash list of the same name.
+            BuildCashTable(0)
             Me.Close()
         End If
     End Sub

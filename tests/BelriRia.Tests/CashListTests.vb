@@ -60,6 +60,24 @@ Public Class CashListTests
     End Sub
 
     <Fact>
+    Public Sub CancelPutsTheBillsPackedItemsBackAndClosesTheList()
+        _db.DoSQL("CREATE TABLE tblItemMaster (ItemID INTEGER, ItemNameTamil TEXT)")
+        _db.DoSQL("CREATE TABLE tblSales (ItemID INTEGER, Particulars TEXT, PackedQuantity REAL, Pack INTEGER, Status TEXT, BillNumberFull INTEGER)")
+        _db.DoSQL("INSERT INTO tblSales VALUES (1, 'Box', 4, 3, 'Pack', 9)")
+        _db.DoSQL("INSERT INTO tblSales VALUES (2, 'Box', 4, 3, 'Pack', 8)")
+        KeyFields.PackKey = 3
+        Dim list As frmCashMain = CashList()
+        list.txtBillNumber2.Tag = 9
+
+        Using New ModalAnswers()
+            WindowActions.Click(list.Mtb_Main, list.btnCancel)
+        End Using
+
+        Assert.Equal("Save|0;Pack|4", String.Join(";", ExecSQLReturnDT("SELECT Status, PackedQuantity FROM tblSales ORDER BY BillNumberFull DESC").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString())))
+        Assert.Empty(Application.OpenForms.OfType(Of frmCashMain)())
+    End Sub
+
+    <Fact>
     Public Sub TheToolBarMovesThroughTheListAndCloses()
         Dim list As frmCashMain = CashList()
         Dim sales As New DataTable()
