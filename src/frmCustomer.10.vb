@@ -29,4 +29,26 @@ Partial Public Class frmCustomer
 
     End Sub
 
+    ''' <summary>
+    ''' Writes the checked entry to the Customer table: a new row while the window is on a new
+    ''' customer, else the row of the customer loaded from the list. The columns are those the
+    ''' window's own plain SQL and list read: customerid, Name and the account code CUFM_CODE.
+    ''' </summary>
+    Private Sub SaveCustomer()
+        Dim sql As String
+        If _autoIdEnabled Then
+            sql = "INSERT INTO Customer (Name, CUFM_CODE) VALUES (?, ?)"
+        Else
+            sql = "UPDATE Customer SET Name = ?, CUFM_CODE = ? WHERE customerid = ?"
+        End If
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        Using command As New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
+            command.Parameters.AddWithValue("?", Trim(txtNameEnglish.Text))
+            command.Parameters.AddWithValue("?", Trim(txtAccountNumber.Text))
+            If Not _autoIdEnabled Then command.Parameters.AddWithValue("?", _customerId)
+            command.ExecuteNonQuery()
+        End Using
+        txtNameEnglish.Tag = Trim(txtNameEnglish.Text)
+    End Sub
+
 End Class

@@ -154,12 +154,13 @@ Partial Public Class frmCustomer
         End Get
     End Property
 
+    Friend ReadOnly Property txtNameEngl As System.Windows.Forms.TextBox
+        Get
+            Return txtNameEnglish
+        End Get
+    End Property
+
     Private Function LoadCustomerList(Optional ByVal SearchMode As Boolean = False, Optional ByVal CustomerId As Long = 0) As DataTable
         Return LoadCustomers(SearchMode, CustomerId)
     End Function
-
-    ''' <summary>The save as the button runs it; it reads neither argument.</summary>
-    Private Sub SaveCustomer()
-        SaveCustomer(Nothing, EventArgs.Empty)
-    End Sub
 End Class

@@ -30,7 +30,6 @@ Partial Class frmCustomer
     Friend WithEvents CloseItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents txtNameEnglish As System.Windows.Forms.TextBox
     Friend WithEvents txtAccountNumber As System.Windows.Forms.TextBox
-    Friend WithEvents txtNameEngl As System.Windows.Forms.TextBox
     Friend WithEvents txtNameArab As System.Windows.Forms.TextBox
     Friend WithEvents txtDetail1 As System.Windows.Forms.TextBox
     Friend WithEvents txtDetail2 As System.Windows.Forms.TextBox
@@ -100,7 +99,6 @@ Partial Class frmCustomer
         Me.chkStatus = New System.Windows.Forms.CheckBox()
         Me.txtNameEnglish = New System.Windows.Forms.TextBox()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.txtNameEngl = New System.Windows.Forms.TextBox()
         Me.txtNameArab = New System.Windows.Forms.TextBox()
         Me.txtDetail1 = New System.Windows.Forms.TextBox()
         Me.txtDetail2 = New System.Windows.Forms.TextBox()
@@ -170,7 +168,6 @@ Partial Class frmCustomer
         Me.EditPanel.Controls.Add(Me.chkStatus)
         Me.EditPanel.Controls.Add(Me.txtNameEnglish)
         Me.EditPanel.Controls.Add(Me.txtAccountNumber)
-        Me.EditPanel.Controls.Add(Me.txtNameEngl)
         Me.EditPanel.Controls.Add(Me.txtNameArab)
         Me.EditPanel.Controls.Add(Me.txtDetail1)
         Me.EditPanel.Controls.Add(Me.txtDetail2)
@@ -281,11 +278,6 @@ Partial Class frmCustomer
         '
         Me.txtAccountNumber.Name = "txtAccountNumber"
         Me.txtAccountNumber.Size = New System.Drawing.Size(120, 22)
-        '
-        'txtNameEngl
-        '
-        Me.txtNameEngl.Name = "txtNameEngl"
-        Me.txtNameEngl.Size = New System.Drawing.Size(120, 22)
         '
         'txtNameArab
         '

@@ -5,7 +5,9 @@ Partial Public Class frmEmployee
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' The employees' table and its key, as the lists' queries name them.
+    ''' The employees' table and its key. The key is the column the list's summary reads by name;
+    ''' the window's own queries name the table only in hidden strings, so its name here is the
+    ''' plain one the key suggests.
     ''' </summary>
     Private Const EmployeeTable As String = "Employees"
     Private Const EmployeeKey As String = "EmployeeID"

@@ -15,8 +15,8 @@ Partial Public Class frmEmployee
 
     Private _employeeId As Integer
     Private _autoIdEnabled As Boolean
-    Private _dataBase As clsDataBase
-    Private _comboBoxData As clsComboBoxData
+    Private _dataBase As New clsDataBase
+    Private _comboBoxData As New clsComboBoxData
 
 #End Region
 

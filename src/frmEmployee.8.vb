@@ -76,7 +76,7 @@ Partial Public Class frmEmployee
         End If
     End Sub
 
-    Private Sub OnSaveClick(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub OnSaveClick(sender As Object, e As EventArgs) Handles btnFilter.Click
         ' This call runs before the initialization check, so it runs even when the grid is not
         ' loaded.
         Dim mResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)

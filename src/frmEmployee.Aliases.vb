@@ -198,10 +198,6 @@ Partial Public Class frmEmployee
     ''' The window's procedures under the names its pieces call them by, each forwarding to the one
     ''' that does it.
     ''' </summary>
-    Private Function BuildEmployeeTable(Optional ByVal IsSearch As Boolean = False, Optional ByVal id_Employee As Long = 0) As DataTable
-        Return LoadEmployeeTable(IsSearch, id_Employee)
-    End Function
-
     Private Sub SaveEmployee2(ByVal sender As System.Object, ByVal e As System.EventArgs)
         PrintGrid(sender, e)
     End Sub

@@ -37,6 +37,7 @@ Partial Class frmEmployee
         Me.gridEmployee = New DevExpress.XtraGrid.GridControl()
         Me.viewEmployee = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.btnResetSearch = New System.Windows.Forms.Button()
+        Me.btnFilter = New System.Windows.Forms.Button()
         Me.lblCriteria0 = New System.Windows.Forms.Label()
         Me.lblCriteria1 = New System.Windows.Forms.Label()
         Me.lblCriteria2 = New System.Windows.Forms.Label()
@@ -285,6 +286,7 @@ Partial Class frmEmployee
         Me.gpDatagrid.BackColor = System.Drawing.Color.Transparent
         Me.gpDatagrid.Controls.Add(Me.gridEmployee)
         Me.gpDatagrid.Controls.Add(Me.btnResetSearch)
+        Me.gpDatagrid.Controls.Add(Me.btnFilter)
         Me.gpDatagrid.Controls.Add(Me.lblCriteria0)
         Me.gpDatagrid.Controls.Add(Me.lblCriteria1)
         Me.gpDatagrid.Controls.Add(Me.lblCriteria2)
@@ -339,6 +341,13 @@ Partial Class frmEmployee
         Me.btnResetSearch.Size = New System.Drawing.Size(27, 27)
         Me.btnResetSearch.TabIndex = 9
         Me.btnResetSearch.UseVisualStyleBackColor = False
+        '
+        'btnFilter
+        '
+        Me.btnFilter.Location = New System.Drawing.Point(710, 44)
+        Me.btnFilter.Name = "btnFilter"
+        Me.btnFilter.Size = New System.Drawing.Size(76, 27)
+        Me.btnFilter.Text = "Filtrar"
         '
         'lblCriteria0
         '
@@ -642,6 +651,7 @@ Partial Class frmEmployee
     Friend WithEvents gridEmployee As DevExpress.XtraGrid.GridControl
     Friend WithEvents viewEmployee As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents btnResetSearch As System.Windows.Forms.Button
+    Friend WithEvents btnFilter As System.Windows.Forms.Button
     Friend WithEvents lblCriteria0 As System.Windows.Forms.Label
     Friend WithEvents lblCriteria1 As System.Windows.Forms.Label
     Friend WithEvents lblCriteria2 As System.Windows.Forms.Label

@@ -38,7 +38,7 @@ Partial Public Class frmEmployee
         ' The shared connection is opened only when its state equals that configured value;
         ' otherwise it is used as is.
         If CInt(DatabaseModule.Connection.State) = ConstantTable.ReadInt32(43080) Then DatabaseModule.Connection.Open()
-        DatabaseModule.Command = New SqlCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
         RecordCount = ConstantTable.ReadInt32(43084)
         While DatabaseModule.Reader.Read()
@@ -57,7 +57,7 @@ Partial Public Class frmEmployee
 
         txtSearch.Text = ""
         txtSearch.Focus()
-        lblRecordCount.Text = StringTable2.GetString(29531) & CStr(RecordCount) & StringTable2.GetString(29550)
+        lblCount.Text = StringTable2.GetString(29531) & CStr(RecordCount) & StringTable2.GetString(29550)
         Return _employeeTable
     End Function
 End Class

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Windows.Forms
 Imports Support
 
 ''' <summary>
@@ -22,9 +23,23 @@ Public Class CustomerTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _form.Dispose()
+        WindowActions.CloseAll()
         DatabaseModule.Connection.Close()
         File.Delete(_path)
     End Sub
+
+    ''' <summary>
+    ''' The customer window as the main window's Customer item opens it; the customer group dialog
+    ''' that its activation shows (the dialogs' part) is a window that closes itself here.
+    ''' </summary>
+    Friend Shared Function OpenedCustomerWindow(ByVal main As frmMain) As frmCustomer
+        Dim window As frmCustomer = Global.BelriRia.My.MyProject.Forms.frmCustomer
+        window.frmCustomerGroup = New ClosingWindow()
+        Using New ModalAnswers()
+            WindowActions.Click(main.RibbonBar1, main.itemCustomer)
+        End Using
+        Return window
+    End Function
 
     <Fact>
     Public Sub GridListsTheCustomerRowsItIsBoundTo()
@@ -32,6 +47,24 @@ Public Class CustomerTests
 
         Assert.Equal(2, _form.GridView1.RowCount)
         Assert.Equal("Anan Trading", _form.GridView1.GetRowCellValue(1, "CustomerName"))
+    End Sub
+
+    <Fact>
+    Public Sub ApplyOnANewCustomerAddsItsRowAndKeepsTheOthers()
+        _db.DoSQL("ALTER TABLE Customer ADD COLUMN Name TEXT")
+        _db.DoSQL("ALTER TABLE Customer ADD COLUMN CUFM_CODE TEXT")
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        Dim window As frmCustomer = OpenedCustomerWindow(main)
+        window.txtNameEnglish.Text = "Anan Trading"
+        window.txtAccountNumber.Text = "C002"
+
+        ' The name check's query is a hidden string; its error is answered.
+        Using New ModalAnswers()
+            window.cmdApply.PerformClick()
+        End Using
+
+        Assert.Equal(3L, _db.RecordCount("SELECT * FROM Customer"))
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM Customer WHERE Name = 'Anan Trading' AND CUFM_CODE = 'C002'"))
     End Sub
 
     <Theory>
@@ -45,5 +78,15 @@ Public Class CustomerTests
         Dim format As MethodInfo = GetType(frmCustomer).GetMethod("FormatContactLine", BindingFlags.NonPublic Or BindingFlags.Instance)
 
         Assert.Equal(expected, format.Invoke(_form, New Object() {isCorp, separator, "12 Main St", city, state, "62701"}))
+    End Sub
+End Class
+
+''' <summary>A dialog that closes as soon as it is shown, standing for a dialog the test passes.</summary>
+Friend Class ClosingWindow
+    Inherits Form
+
+    Protected Overrides Sub OnShown(ByVal e As EventArgs)
+        MyBase.OnShown(e)
+        Close()
     End Sub
 End Class

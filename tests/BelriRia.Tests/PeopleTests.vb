@@ -128,6 +128,46 @@ Public Class PeopleTests
         Assert.True(employees.IsDisposed)
     End Sub
 
+    Private Function OpenedEmployeeWindow() As frmEmployee
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
+        WindowActions.ClickTile("EMPLOYEE")
+        Return Application.OpenForms.OfType(Of frmEmployee)().Single()
+    End Function
+
+    <Fact>
+    Public Sub FilterAsksForThePeriodAndKeepsTheListWhenNoneIsChosen()
+        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        Dim list As Object = employees.gridEmployee.DataSource
+        ' The period dialog is the dialogs' part; here a plain window, closed unanswered.
+        ReportContext.ActiveDocument.Instance = New Form() With {.Text = "period"}
+        DatabaseModule.IsInitialized = False
+
+        Using answers As New ModalAnswers(False)
+            employees.btnFilter.PerformClick()
+            Assert.Equal({"Form"}, answers.Shown)
+        End Using
+        Assert.Same(list, employees.gridEmployee.DataSource)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheFocusedEmployeeOnceConfirmed()
+        _db.DoSQL("CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY, Name TEXT)")
+        _db.DoSQL("INSERT INTO Employees VALUES (4, 'Ann')")
+        _db.DoSQL("INSERT INTO Employees VALUES (9, 'Bee')")
+        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        _db.DataSetBound("SELECT * FROM Employees ORDER BY EmployeeID", "Employees", employees.gridEmployee)
+        employees.viewEmployee.FocusedRowHandle = 1
+
+        ' The list's reload after the delete runs the list's hidden SQL and stops there.
+        Using New ModalAnswers() With {.PressYes = True}
+            Record.Exception(Sub() WindowActions.Click(employees.MetroToolbar, employees.btnDelete))
+        End Using
+
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM Employees WHERE EmployeeID = 4"))
+        Assert.Equal(0L, _db.RecordCount("SELECT * FROM Employees WHERE EmployeeID = 9"))
+    End Sub
+
     <Fact>
     Public Sub EnterInTheEmployeePhoneAndMobileBoxesIsSwallowed()
         Using window As New frmEmployee()
@@ -331,6 +371,8 @@ Friend NotInheritable Class ModalAnswers
     Private ReadOnly _timer As New Timer() With {.Interval = 50}
     Private ReadOnly _pressOK As Boolean
     Friend ReadOnly Shown As New List(Of String)
+    ''' <summary>Answers a Yes/No question with Yes instead of closing it.</summary>
+    Friend PressYes As Boolean
 
     Friend Sub New(Optional ByVal pressOK As Boolean = True)
         _pressOK = pressOK
@@ -342,7 +384,7 @@ Friend NotInheritable Class ModalAnswers
         For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
             Dim text As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Shown.Add(If(text Is Nothing, box.GetType().Name, CStr(text.GetValue(box))))
-            Dim ok As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK")
+            Dim ok As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK" OrElse (PressYes AndAlso b.Text.Replace("&", "") = "Yes"))
             If _pressOK AndAlso ok IsNot Nothing Then ok.PerformClick() Else box.Close()
         Next
     End Sub
