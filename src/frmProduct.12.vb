@@ -36,7 +36,7 @@ Partial Public Class frmProduct
     ''' <summary>
     ''' Same flow as AddFirstComboItem, applied to cmbType with strProduct.
     ''' </summary>
-    Private Sub AddSecondComboItem(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddSecondComboItem(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnProductType.Click
         DatabaseModule.Caption = strModuleCaption
         DatabaseModule.IsReaderOpen = False
 
@@ -163,7 +163,7 @@ Partial Public Class frmProduct
 
     End Sub
 
-    Private Sub LoadProductGrid(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadProductGrid(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' When the view has no rows, grouping, the summary and the button states are all left
         ' unchanged.
         If TryCast(grdProductList.MainView, GridView).RowCount <> 0 Then

@@ -52,7 +52,7 @@ Partial Public Class frmProduct
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ExportToPdf(sender As Object, e As EventArgs)
+    Private Sub ExportToPdf(sender As Object, e As EventArgs) Handles itemExport.Click
         If GrdVwTransaction.RowCount = 0 Then
 
         Else
@@ -92,7 +92,7 @@ Partial Public Class frmProduct
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ExportToExcel(sender As Object, e As EventArgs)
+    Private Sub ExportToExcel(sender As Object, e As EventArgs) Handles itemExportXLS.Click
         If GrdVwTransaction.RowCount = 0 Then
 
         Else

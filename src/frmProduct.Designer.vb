@@ -175,21 +175,50 @@ Partial Class frmProduct
         Me.ProductPicture = New System.Windows.Forms.PictureBox()
         Me.grdProduct = New DevExpress.XtraGrid.GridControl()
         Me.grdProductView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.gcProduct = New DevExpress.XtraGrid.GridControl()
-        Me.gvProduct = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.GrdTransaction = New DevExpress.XtraGrid.GridControl()
-        Me.GrdVwTransaction = New DevExpress.XtraGrid.Views.Grid.GridView()
+        ' The product list is one grid and one view; the pieces' other names for it are set to them.
+        Me.gcProduct = Me.grdProduct
+        Me.gvProduct = Me.grdProductView
+        Me.GrdTransaction = Me.grdProduct
+        Me.GrdVwTransaction = Me.grdProductView
+        Me.grdProductList = Me.grdProduct
+        Me.gvProductList = Me.grdProductView
+        Me.grdSearch = Me.grdProduct
+        Me.BarcodeProduct = Me.grdProductView
+        Me.dgvData = Me.grdProduct
+        Me.GridView1 = Me.grdProductView
         Me.GridControl2 = New DevExpress.XtraGrid.GridControl()
         Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.grdProductList = New DevExpress.XtraGrid.GridControl()
-        Me.gvProductList = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.grdSearch = New DevExpress.XtraGrid.GridControl()
-        Me.BarcodeProduct = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.dgvData = New DevExpress.XtraGrid.GridControl()
-        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.repDescCol = New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit()
         Me.tipOwner = New DevExpress.Utils.ToolTipController()
+        Me.MetroToolbar1 = New DevComponents.DotNetBar.Metro.MetroToolbar()
+        Me.itemExport = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnProductType = New System.Windows.Forms.Button()
         Me.SuspendLayout()
+        '
+        'MetroToolbar1
+        '
+        Me.MetroToolbar1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemExport, Me.itemExportXLS})
+        Me.MetroToolbar1.Name = "MetroToolbar1"
+        Me.MetroToolbar1.Size = New System.Drawing.Size(928, 40)
+        '
+        'itemExport
+        '
+        Me.itemExport.Name = "itemExport"
+        Me.itemExport.Text = "PDF"
+        '
+        'itemExportXLS
+        '
+        Me.itemExportXLS.Name = "itemExportXLS"
+        Me.itemExportXLS.Text = "Excel"
+        '
+        'btnProductType
+        '
+        Me.btnProductType.Location = New System.Drawing.Point(686, 144)
+        Me.btnProductType.Name = "btnProductType"
+        Me.btnProductType.Size = New System.Drawing.Size(26, 22)
+        Me.btnProductType.Text = "..."
         '
         'lblProductCode
         '
@@ -720,7 +749,7 @@ Partial Class frmProduct
         '
         Me.grdProduct.Location = New System.Drawing.Point(8, 330)
         Me.grdProduct.Name = "grdProduct"
-        Me.grdProduct.Size = New System.Drawing.Size(300, 110)
+        Me.grdProduct.Size = New System.Drawing.Size(606, 226)
         Me.grdProduct.TabIndex = 70
         Me.grdProduct.MainView = Me.grdProductView
         '
@@ -729,37 +758,11 @@ Partial Class frmProduct
         Me.grdProductView.GridControl = Me.grdProduct
         Me.grdProductView.Name = "grdProductView"
         '
-        'gcProduct
-        '
-        Me.gcProduct.Location = New System.Drawing.Point(314, 330)
-        Me.gcProduct.Name = "gcProduct"
-        Me.gcProduct.Size = New System.Drawing.Size(300, 110)
-        Me.gcProduct.TabIndex = 71
-        Me.gcProduct.MainView = Me.gvProduct
-        '
-        'gvProduct
-        '
-        Me.gvProduct.GridControl = Me.gcProduct
-        Me.gvProduct.Name = "gvProduct"
-        '
-        'GrdTransaction
-        '
-        Me.GrdTransaction.Location = New System.Drawing.Point(620, 330)
-        Me.GrdTransaction.Name = "GrdTransaction"
-        Me.GrdTransaction.Size = New System.Drawing.Size(300, 110)
-        Me.GrdTransaction.TabIndex = 72
-        Me.GrdTransaction.MainView = Me.GrdVwTransaction
-        '
-        'GrdVwTransaction
-        '
-        Me.GrdVwTransaction.GridControl = Me.GrdTransaction
-        Me.GrdVwTransaction.Name = "GrdVwTransaction"
-        '
         'GridControl2
         '
-        Me.GridControl2.Location = New System.Drawing.Point(8, 446)
+        Me.GridControl2.Location = New System.Drawing.Point(620, 330)
         Me.GridControl2.Name = "GridControl2"
-        Me.GridControl2.Size = New System.Drawing.Size(300, 110)
+        Me.GridControl2.Size = New System.Drawing.Size(300, 226)
         Me.GridControl2.TabIndex = 73
         Me.GridControl2.MainView = Me.GridView2
         '
@@ -768,51 +771,14 @@ Partial Class frmProduct
         Me.GridView2.GridControl = Me.GridControl2
         Me.GridView2.Name = "GridView2"
         '
-        'grdProductList
-        '
-        Me.grdProductList.Location = New System.Drawing.Point(314, 446)
-        Me.grdProductList.Name = "grdProductList"
-        Me.grdProductList.Size = New System.Drawing.Size(300, 110)
-        Me.grdProductList.TabIndex = 74
-        Me.grdProductList.MainView = Me.gvProductList
-        '
-        'gvProductList
-        '
-        Me.gvProductList.GridControl = Me.grdProductList
-        Me.gvProductList.Name = "gvProductList"
-        '
-        'grdSearch
-        '
-        Me.grdSearch.Location = New System.Drawing.Point(620, 446)
-        Me.grdSearch.Name = "grdSearch"
-        Me.grdSearch.Size = New System.Drawing.Size(300, 110)
-        Me.grdSearch.TabIndex = 75
-        Me.grdSearch.MainView = Me.BarcodeProduct
-        '
-        'BarcodeProduct
-        '
-        Me.BarcodeProduct.GridControl = Me.grdSearch
-        Me.BarcodeProduct.Name = "BarcodeProduct"
-        '
-        'dgvData
-        '
-        Me.dgvData.Location = New System.Drawing.Point(8, 562)
-        Me.dgvData.Name = "dgvData"
-        Me.dgvData.Size = New System.Drawing.Size(300, 110)
-        Me.dgvData.TabIndex = 76
-        Me.dgvData.MainView = Me.GridView1
-        '
-        'GridView1
-        '
-        Me.GridView1.GridControl = Me.dgvData
-        Me.GridView1.Name = "GridView1"
-        '
         'frmProduct
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(928, 686)
+        Me.Controls.Add(Me.MetroToolbar1)
+        Me.Controls.Add(Me.btnProductType)
         Me.Controls.Add(Me.lblProductCode)
         Me.Controls.Add(Me.lblMessage)
         Me.Controls.Add(Me.txtProductCode)
@@ -884,12 +850,7 @@ Partial Class frmProduct
         Me.Controls.Add(Me.pic)
         Me.Controls.Add(Me.ProductPicture)
         Me.Controls.Add(Me.grdProduct)
-        Me.Controls.Add(Me.gcProduct)
-        Me.Controls.Add(Me.GrdTransaction)
         Me.Controls.Add(Me.GridControl2)
-        Me.Controls.Add(Me.grdProductList)
-        Me.Controls.Add(Me.grdSearch)
-        Me.Controls.Add(Me.dgvData)
         Me.KeyPreview = True
         Me.Name = "frmProduct"
         Me.Text = "Product"

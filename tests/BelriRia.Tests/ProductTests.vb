@@ -25,6 +25,7 @@ Public Class ProductTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _form.Dispose()
+        WindowActions.CloseAll()
         DatabaseModule.UserName = ""
         DatabaseModule.Connection.Close()
         File.Delete(_path)
@@ -47,6 +48,23 @@ Public Class ProductTests
         Handle("LoadSelectedItem", EventArgs.Empty)
 
         Assert.Equal("P002", DatabaseModule.UserName)
+    End Sub
+
+    <Fact>
+    Public Sub ExcelExportOfTheProductListAsksWhereToSaveIt()
+        ' Mono shows the save-file dialog as its DialogForm.
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        Using New ModalAnswers(False)
+            WindowActions.Click(main.RibbonBar1, main.itemProduct)
+        End Using
+        Dim window As frmProduct = Application.OpenForms.OfType(Of frmProduct)().Single()
+        ' The list as the save fills it: the window's one product grid.
+        _db.DataSetBound("SELECT P_ID, P_Code AS ProductCode, P_Name FROM tblProduct", "Product", window.grdProduct)
+
+        Using answers As New ModalAnswers(False)
+            WindowActions.Click(window.MetroToolbar1, window.itemExportXLS)
+            Assert.Equal({"DialogForm"}, answers.Shown)
+        End Using
     End Sub
 
     <Fact>
