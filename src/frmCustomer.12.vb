@@ -27,7 +27,7 @@ Partial Public Class frmCustomer
         End If
     End Sub
 
-    Private Sub grvCustomerList_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub grvCustomerList_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GridView1.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' The save runs first, and only then are the key arguments changed.
             HandleCustomerSave(sender, e)
@@ -35,7 +35,7 @@ Partial Public Class frmCustomer
         End If
     End Sub
 
-    Private Sub frmCustomer_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmCustomer_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         DatabaseModule.Caption = "Customer Group"
         Dim j As DialogResult = frmCustomerGroup.ShowDialog()
         If DatabaseModule.IsReaderOpen Then

@@ -8,7 +8,7 @@ Imports Support
 Partial Public Class frmCustomer
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Sub GroupAllData()
+    Public Sub GroupAllData() Handles mnuGroup.Click
         grvCUFM.RefreshData()
         grvCUFM.OptionsView.ShowFooter = True
         grvCUFM.OptionsView.GroupFooterShowMode = GroupFooterShowMode.VisibleAlways
@@ -24,7 +24,7 @@ Partial Public Class frmCustomer
         mnuUnGroup.Visible = True
     End Sub
     '----------------------------------------------------------------------------------------------------
-    Private Sub SaveReportAndOpen(sender As Object, e As EventArgs)
+    Private Sub SaveReportAndOpen(sender As Object, e As EventArgs) Handles itemExportXLS.Click
         ' An empty grid makes the export do nothing, without opening a dialog.
         If grvCUFM.RowCount = 0 Then
         Else
@@ -64,7 +64,7 @@ Partial Public Class frmCustomer
         End If
     End Sub
     '----------------------------------------------------------------------------------------------------
-    Private Sub ExportPrintableReport(sender As Object, e As EventArgs)
+    Private Sub ExportPrintableReport(sender As Object, e As EventArgs) Handles itemPrint.Click
         If grvCUFM.RowCount = 0 Then
         Else
             picSearchCUFM.Visible = False

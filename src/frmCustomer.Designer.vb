@@ -147,7 +147,27 @@ Partial Class frmCustomer
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.EditPanel.SuspendLayout()
         Me.GridMenu.SuspendLayout()
+        Me.MetroToolbar1 = New DevComponents.DotNetBar.Metro.MetroToolbar()
+        Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemPrint = New DevComponents.DotNetBar.ButtonItem()
         Me.SuspendLayout()
+        '
+        'MetroToolbar1
+        '
+        Me.MetroToolbar1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemExportXLS, Me.itemPrint})
+        Me.MetroToolbar1.Name = "MetroToolbar1"
+        Me.MetroToolbar1.Size = New System.Drawing.Size(1000, 40)
+        '
+        'itemExportXLS
+        '
+        Me.itemExportXLS.Name = "itemExportXLS"
+        Me.itemExportXLS.Text = "Excel"
+        '
+        'itemPrint
+        '
+        Me.itemPrint.Name = "itemPrint"
+        Me.itemPrint.Text = "PDF"
         '
         'EditPanel
         '
@@ -505,6 +525,7 @@ Partial Class frmCustomer
         '
         Me.ClientSize = New System.Drawing.Size(1000, 640)
         Me.Controls.Add(Me.dgvData)
+        Me.Controls.Add(Me.MetroToolbar1)
         Me.Controls.Add(Me.FINavigator)
         Me.Controls.Add(Me.lblRecordCount)
         Me.Controls.Add(Me.EditPanel)

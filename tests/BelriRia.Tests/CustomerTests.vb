@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports DevExpress.Data
 Imports Support
 
 ''' <summary>
@@ -65,6 +66,31 @@ Public Class CustomerTests
 
         Assert.Equal(3L, _db.RecordCount("SELECT * FROM Customer"))
         Assert.Equal(1L, _db.RecordCount("SELECT * FROM Customer WHERE Name = 'Anan Trading' AND CUFM_CODE = 'C002'"))
+    End Sub
+
+    <Fact>
+    Public Sub GroupFromTheListMenuCountsTheCustomersInTheFooterAndEachGroup()
+        Dim window As frmCustomer = OpenedCustomerWindow(WindowActions.ShownMain(_path))
+        ' Load sets the list's columns up under hidden names; the list here brings its own.
+        window.GridView1.Columns.Clear()
+        _db.DataSetBound("SELECT CustomerID AS CUFM_CODE, CustomerName FROM Customer", "Customer", window.dgvData)
+
+        window.mnuGroup.PerformClick()
+
+        Assert.Equal(SummaryItemType.Count, window.GridView1.Columns("CUFM_CODE").SummaryItem.SummaryType)
+        Assert.Equal(1, window.GridView1.GroupSummary.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ExcelExportOfTheListAsksWhereToSaveIt()
+        Dim window As frmCustomer = OpenedCustomerWindow(WindowActions.ShownMain(_path))
+        _db.DataSetBound("SELECT * FROM Customer", "Customer", window.dgvData)
+
+        ' Mono shows the save-file dialog as its DialogForm.
+        Using answers As New ModalAnswers(False)
+            WindowActions.Click(window.MetroToolbar1, window.itemExportXLS)
+            Assert.Equal({"DialogForm"}, answers.Shown)
+        End Using
     End Sub
 
     <Theory>
