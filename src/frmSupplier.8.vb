@@ -146,7 +146,7 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub OnNoOpClick(sender As Object, e As EventArgs) Handles itemDisplay.Click
+    Private Sub OnNoOpClick(sender As Object, e As EventArgs)
     End Sub
 
     Private Sub OnFormInitialize(sender As Object, e As EventArgs) Handles Me.Load

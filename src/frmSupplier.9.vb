@@ -43,7 +43,7 @@ Partial Public Class frmSupplier
     ''' </summary>
     Private Sub SaveSupplier()
         Dim columns() As ColumnStruct = SupplierTableColumnStruct
-        Dim values() As Object = {txtSupplierID.Text.Trim(), txtSupplierName.Text.Trim(), txtAddress.Text, txtAmphur.Text, cmbProvince.Text, txtTelephone.Text, txtFacsimile.Text, txtContactPerson.Text, txtMobile.Text, txtEmail.Text}
+        Dim values() As Object = EntryBoxes().Select(Function(box, i) If(i < 2, box.Text.Trim(), box.Text)).ToArray()
         Dim names As New List(Of String)
         For i As Integer = SupIDCol To SupEmailCol
             names.Add(columns(i).ColumnName)
@@ -64,6 +64,51 @@ Partial Public Class frmSupplier
         End Using
         dgvData.DataSource = LoadSuppliers()
         SetControlsEnabled(False)
+    End Sub
+
+    ''' <summary>
+    ''' The entry boxes in the order of the supplier table's columns that the list shows and the
+    ''' save writes (identifier to e-mail).
+    ''' </summary>
+    Private Function EntryBoxes() As Control()
+        Return {txtSupplierID, txtSupplierName, txtAddress, txtAmphur, cmbProvince, txtTelephone, txtFacsimile, txtContactPerson, txtMobile, txtEmail}
+    End Function
+
+    ''' <summary>
+    ''' Add: empty boxes, unlocked for a new supplier.
+    ''' </summary>
+    Private Sub AddSupplier(ByVal sender As Object, ByVal e As EventArgs) Handles itemAdd.Click
+        For Each box As Control In EntryBoxes()
+            box.Text = ""
+            box.Tag = Nothing
+        Next
+        _isEditing = False
+        SetControlsEnabled(True)
+        txtSupplierID.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Edit: the focused supplier's columns in the boxes, unlocked; the save then updates its row.
+    ''' </summary>
+    Private Sub EditSupplier(ByVal sender As Object, ByVal e As EventArgs) Handles itemEdit.Click
+        Dim row As DataRow = GridView1.GetFocusedDataRow()
+        If row Is Nothing Then Exit Sub
+        Dim boxes() As Control = EntryBoxes()
+        For i As Integer = 0 To boxes.Length - 1
+            boxes(i).Text = row(i).ToString()
+            ' The save's duplicate checks skip a code or name that is still the supplier's own.
+            boxes(i).Tag = boxes(i).Text
+        Next
+        _isEditing = True
+        SetControlsEnabled(True)
+        txtSupplierName.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Display: the list searched in the focused column for the text the user gives.
+    ''' </summary>
+    Private Sub SearchFocusedColumn(ByVal sender As Object, ByVal e As EventArgs) Handles itemDisplay.Click
+        If GridView1.FocusedColumn IsNot Nothing Then LoadSupplierGrid(True, GridView1.Columns.IndexOf(GridView1.FocusedColumn))
     End Sub
 
     ''' <summary>

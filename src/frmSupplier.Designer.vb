@@ -35,6 +35,8 @@ Partial Class frmSupplier
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.MetroToolbar1 = New DevComponents.DotNetBar.Metro.MetroToolbar()
+        Me.itemAdd = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemEdit = New DevComponents.DotNetBar.ButtonItem()
         Me.ItemSave = New DevComponents.DotNetBar.ButtonItem()
         Me.ItemSelect = New DevComponents.DotNetBar.ButtonItem()
         Me.itemDisplay = New DevComponents.DotNetBar.ButtonItem()
@@ -71,10 +73,20 @@ Partial Class frmSupplier
         'MetroToolbar1
         '
         Me.MetroToolbar1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ItemSave, Me.ItemSelect, Me.itemDisplay, Me.btnItemGroupSale, Me.btnFirst, Me.btnPrevious, Me.btnNext, Me.btnLast, Me.ItemPrint, Me.itemExport, Me.ItemClose})
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemAdd, Me.itemEdit, Me.ItemSave, Me.ItemSelect, Me.itemDisplay, Me.btnItemGroupSale, Me.btnFirst, Me.btnPrevious, Me.btnNext, Me.btnLast, Me.ItemPrint, Me.itemExport, Me.ItemClose})
         Me.MetroToolbar1.Location = New System.Drawing.Point(0, 0)
         Me.MetroToolbar1.Name = "MetroToolbar1"
         Me.MetroToolbar1.Size = New System.Drawing.Size(1000, 36)
+        '
+        'itemAdd
+        '
+        Me.itemAdd.Name = "itemAdd"
+        Me.itemAdd.Text = "Add"
+        '
+        'itemEdit
+        '
+        Me.itemEdit.Name = "itemEdit"
+        Me.itemEdit.Text = "Edit"
         '
         'ItemSave
         '

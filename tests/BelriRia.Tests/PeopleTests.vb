@@ -219,6 +219,62 @@ Public Class PeopleTests
         Assert.True(window.IsDisposed)
     End Sub
 
+    Private Function OpenedSupplierWindow() As frmSupplier
+        _db.DoSQL("CREATE TABLE tblSupplier (SupplierID TEXT, SupplierName TEXT, Address TEXT, Address2 TEXT, Address3 TEXT, Phone TEXT, Fax TEXT, Contact TEXT, Mobile TEXT, Email TEXT)")
+        _db.DoSQL("INSERT INTO tblSupplier VALUES ('S01', 'Anan', '1 Road', 'Soi 2', 'Bangkok', '021', '022', 'Ann', '081', 'a@x.th')")
+        _db.DoSQL("INSERT INTO tblSupplier VALUES ('S02', 'Boon', '', '', '', '', '', '', '', '')")
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar1, main.itemSupplier)
+        Dim window As frmSupplier = Application.OpenForms.OfType(Of frmSupplier)().Single()
+        window.dgvData.DataSource = DBManager.GetDataTable("SELECT * FROM tblSupplier")
+        Return window
+    End Function
+
+    <Fact>
+    Public Sub EditPutsTheFocusedSupplierInTheUnlockedBoxesAndSaveUpdatesItsRow()
+        Dim window As frmSupplier = OpenedSupplierWindow()
+        window.GridView1.FocusedRowHandle = 0
+
+        WindowActions.Click(window.MetroToolbar1, window.itemEdit)
+        Assert.Equal({"S01", "Anan", "a@x.th"}, {window.txtSupplierID.Text, window.txtSupplierName.Text, window.txtEmail.Text})
+        Assert.True(window.ItemSave.Enabled)
+        window.txtEmail.Text = "ann@x.th"
+        WindowActions.Click(window.MetroToolbar1, window.ItemSave)
+
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM tblSupplier WHERE SupplierID = 'S01' AND SupplierName = 'Anan' AND Email = 'ann@x.th'"))
+        Assert.Equal(2L, _db.RecordCount("SELECT * FROM tblSupplier"))
+    End Sub
+
+    <Fact>
+    Public Sub AddEmptiesAndUnlocksTheBoxesForANewSupplier()
+        Dim window As frmSupplier = OpenedSupplierWindow()
+        window.GridView1.FocusedRowHandle = 0
+        WindowActions.Click(window.MetroToolbar1, window.itemEdit)
+
+        WindowActions.Click(window.MetroToolbar1, window.itemAdd)
+
+        Assert.Equal("", window.txtSupplierID.Text & window.txtSupplierName.Text & window.txtEmail.Text)
+        Assert.True(window.GroupBox1.Enabled)
+        Assert.True(window.ItemSave.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub DisplayAsksForTheTextToFindInTheFocusedColumnAndAnEmptyAnswerListsEverySupplier()
+        Dim window As frmSupplier = OpenedSupplierWindow()
+        window.dgvData.DataSource = DBManager.GetDataTable("SELECT * FROM tblSupplier WHERE SupplierID = 'S01'")
+        ' The user clicks a name cell; the load's column setup hides the columns here.
+        window.GridView1.Columns(1).Visible = True
+        Dim cells As DataGridView = window.dgvData.Controls.OfType(Of DataGridView)().Single()
+        cells.CurrentCell = cells.Rows(0).Cells(0)
+
+        Using answers As New ModalAnswers(False)
+            WindowActions.Click(window.MetroToolbar1, window.itemDisplay)
+            Assert.Single(answers.Shown)
+        End Using
+
+        Assert.Equal(2, window.GridView1.RowCount)
+    End Sub
+
     <Theory>
     <InlineData("", "Anan")>
     <InlineData("S09", "  ")>
