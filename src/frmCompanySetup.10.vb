@@ -7,7 +7,7 @@ Partial Public Class frmCompanySetup
 #End Region ' Class Member
 
 #Region "Save Part"
-    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProvince.Click
         Support.DatabaseModule.Caption = Support.StringTable2.GetString(62543)
         Dim result As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.Prompt)
         ' Lists are reloaded only when IsReaderOpen is true after the prompt. Otherwise the combo
@@ -119,7 +119,7 @@ Partial Public Class frmCompanySetup
 #End Region ' Key Part
 
 #Region "LogoImage part"
-    Private Sub OnBrowseImageClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnBrowseImageClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         Dim dialog As OpenFileDialog = Support.CodeGenerator.Run()
         Dim logoImage As System.Drawing.Image
         Dim fileInfo As FileInfo
@@ -181,7 +181,7 @@ Partial Public Class frmCompanySetup
         End If
     End Sub
 
-    Private Sub OnClearImageClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnClearImageClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteImg.Click
         Support.ControlLookup.Invoke(Me.picLogo, Support.SelfHolder013.Run(Support.DayHolder.Run(Support.DatabaseModule.MessageText, Support.StringTable2.GetString(61446))))
         ' This is emptied after the replacement picture is loaded. _previousImagePath keeps its
         ' value, so a later rejected browse restores that path, not the cleared one.

@@ -4,11 +4,11 @@ Imports Support
 Partial Public Class frmCompanySetup
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnSaveSettingsClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveSettingsClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox15.TextChanged, CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, ComboBox1.SelectedIndexChanged
         lblInfo.Text = TextBox15.Text & GetCheckBoxFlagText(CheckBox1) & GetCheckBoxAmountText(CheckBox2) & GetCheckBoxLabelText(CheckBox3) & GetComboItemText(ComboBox1)
     End Sub
 
-    Private Sub ValidateInputs(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateInputs(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox9.Leave
         ' A whitespace-only value is not empty, so it is kept and gets no default.
         If TextBox9.Text = "" Or Len(TextBox9.Text) = 0 Then
             TextBox9.Text = StringTable2.GetString(12928)

@@ -21,7 +21,7 @@ Partial Class frmCompanySetup
         End If
     End Sub
 
-    Private Sub RefreshPreviewText(sender As Object, e As EventArgs)
+    Private Sub RefreshPreviewText(sender As Object, e As EventArgs) Handles txtCollectionSettings.TextChanged
         ' The whole label is rebuilt from the current state of every control, so the result does
         ' not depend on which control fired the event. The pieces are joined in a fixed order with
         ' no separator, so reordering them changes the text. An empty text box leaves only the
@@ -29,7 +29,7 @@ Partial Class frmCompanySetup
         lblCheckBoxSettings.Text = txtCollectionSettings.Text & GetCheckBoxFlagText(chkCollectionUseMoveOnDate) & GetCheckBoxAmountText(chkCollectionUseSKUSaleReportPrint) & GetCheckBoxLabelText(chkCollectionUsePOSScreenType1) & GetComboItemText(cboCollectionDefaultMemoHead)
     End Sub
 
-    Private Sub RefreshPreviewTextAlt(sender As Object, e As EventArgs)
+    Private Sub RefreshPreviewTextAlt(sender As Object, e As EventArgs) Handles chkCollectionUseMoveOnDate.CheckedChanged
         lblCheckBoxSettings.Text = txtCollectionSettings.Text & GetCheckBoxFlagText(chkCollectionUseMoveOnDate) & GetCheckBoxAmountText(chkCollectionUseSKUSaleReportPrint) & GetCheckBoxLabelText(chkCollectionUsePOSScreenType1) & GetComboItemText(cboCollectionDefaultMemoHead)
     End Sub
 
@@ -45,24 +45,24 @@ Partial Class frmCompanySetup
         End If
     End Sub
 
-    Private Sub RefreshPreviewTextSecond(sender As Object, e As EventArgs)
+    Private Sub RefreshPreviewTextSecond(sender As Object, e As EventArgs) Handles chkCollectionUseSKUSaleReportPrint.CheckedChanged
         lblCheckBoxSettings.Text = txtCollectionSettings.Text & GetCheckBoxFlagText(chkCollectionUseMoveOnDate) & GetCheckBoxAmountText(chkCollectionUseSKUSaleReportPrint) & GetCheckBoxLabelText(chkCollectionUsePOSScreenType1) & GetComboItemText(cboCollectionDefaultMemoHead)
     End Sub
 
-    Private Sub RefreshPreviewTextThird(sender As Object, e As EventArgs)
+    Private Sub RefreshPreviewTextThird(sender As Object, e As EventArgs) Handles chkCollectionUsePOSScreenType1.CheckedChanged
         lblCheckBoxSettings.Text = txtCollectionSettings.Text & GetCheckBoxFlagText(chkCollectionUseMoveOnDate) & GetCheckBoxAmountText(chkCollectionUseSKUSaleReportPrint) & GetCheckBoxLabelText(chkCollectionUsePOSScreenType1) & GetComboItemText(cboCollectionDefaultMemoHead)
     End Sub
 
-    Private Sub RefreshPreviewTextFourth(sender As Object, e As EventArgs)
+    Private Sub RefreshPreviewTextFourth(sender As Object, e As EventArgs) Handles cboCollectionDefaultMemoHead.SelectedIndexChanged
         lblCheckBoxSettings.Text = txtCollectionSettings.Text & GetCheckBoxFlagText(chkCollectionUseMoveOnDate) & GetCheckBoxAmountText(chkCollectionUseSKUSaleReportPrint) & GetCheckBoxLabelText(chkCollectionUsePOSScreenType1) & GetComboItemText(cboCollectionDefaultMemoHead)
     End Sub
 
-    Private Sub ShowOptionsSummary(sender As Object, e As EventArgs)
+    Private Sub ShowOptionsSummary(sender As Object, e As EventArgs) Handles txtDefaultMessage.TextChanged
         ' Rebuilt in full on each call, in the same order as the other summary handlers.
         lblDefaultMessage.Text = txtDefaultMessage.Text & GetCheckBoxFlagText(chkShowMessageAtInvoice) & GetCheckBoxAmountText(chkPrintMessageBeforeInvoice) & GetComboItemText(cboDefaultMessageList)
     End Sub
 
-    Private Sub ShowOptionsSummaryAlt(sender As Object, e As EventArgs)
+    Private Sub ShowOptionsSummaryAlt(sender As Object, e As EventArgs) Handles chkShowMessageAtInvoice.CheckedChanged
         lblDefaultMessage.Text = txtDefaultMessage.Text & GetCheckBoxFlagText(chkShowMessageAtInvoice) & GetCheckBoxAmountText(chkPrintMessageBeforeInvoice) & GetComboItemText(cboDefaultMessageList)
     End Sub
 
@@ -75,11 +75,11 @@ Partial Class frmCompanySetup
         End If
     End Sub
 
-    Private Sub ShowOptionsSummarySecond(sender As Object, e As EventArgs)
+    Private Sub ShowOptionsSummarySecond(sender As Object, e As EventArgs) Handles chkPrintMessageBeforeInvoice.CheckedChanged
         lblDefaultMessage.Text = txtDefaultMessage.Text & GetCheckBoxFlagText(chkShowMessageAtInvoice) & GetCheckBoxAmountText(chkPrintMessageBeforeInvoice) & GetComboItemText(cboDefaultMessageList)
     End Sub
 
-    Private Sub ShowOptionsSummaryThird(sender As Object, e As EventArgs)
+    Private Sub ShowOptionsSummaryThird(sender As Object, e As EventArgs) Handles cboDefaultMessageList.SelectedIndexChanged
         lblDefaultMessage.Text = txtDefaultMessage.Text & GetCheckBoxFlagText(chkShowMessageAtInvoice) & GetCheckBoxAmountText(chkPrintMessageBeforeInvoice) & GetComboItemText(cboDefaultMessageList)
     End Sub
 End Class

@@ -24,4 +24,9 @@ Partial Public Class frmCompanySetup
         End Select
     End Sub
 
+    ''' <summary>The close button does what F12 does.</summary>
+    Private Sub OnCloseClick(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
 End Class

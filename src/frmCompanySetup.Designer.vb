@@ -181,7 +181,6 @@ Partial Class frmCompanySetup
         Me.btnSave = New System.Windows.Forms.Button()
         Me.cboCollectionDefaultMemoHead = New System.Windows.Forms.ComboBox()
         Me.cboDefaultMessageList = New System.Windows.Forms.ComboBox()
-        Me.cboField01 = New System.Windows.Forms.ComboBox()
         Me.cboField02 = New System.Windows.Forms.ComboBox()
         Me.cboField03 = New System.Windows.Forms.ComboBox()
         Me.cboField04 = New System.Windows.Forms.ComboBox()
@@ -190,21 +189,6 @@ Partial Class frmCompanySetup
         Me.cboList1 = New System.Windows.Forms.ComboBox()
         Me.cboList2 = New System.Windows.Forms.ComboBox()
         Me.cboList3 = New System.Windows.Forms.ComboBox()
-        Me.cboOption01 = New System.Windows.Forms.ComboBox()
-        Me.cboOption02 = New System.Windows.Forms.ComboBox()
-        Me.cboOption03 = New System.Windows.Forms.ComboBox()
-        Me.cboOption04 = New System.Windows.Forms.ComboBox()
-        Me.cboOption05 = New System.Windows.Forms.ComboBox()
-        Me.cboOption06 = New System.Windows.Forms.ComboBox()
-        Me.cboOption07 = New System.Windows.Forms.ComboBox()
-        Me.cboOption08 = New System.Windows.Forms.ComboBox()
-        Me.cboOption09 = New System.Windows.Forms.ComboBox()
-        Me.cboOption10 = New System.Windows.Forms.ComboBox()
-        Me.cboOption11 = New System.Windows.Forms.ComboBox()
-        Me.cboOption12 = New System.Windows.Forms.ComboBox()
-        Me.cboOption13 = New System.Windows.Forms.ComboBox()
-        Me.cboOption14 = New System.Windows.Forms.ComboBox()
-        Me.cboOption15 = New System.Windows.Forms.ComboBox()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
@@ -227,44 +211,9 @@ Partial Class frmCompanySetup
         Me.chkNISDate = New System.Windows.Forms.CheckBox()
         Me.chkNISDateFiscalYear = New System.Windows.Forms.CheckBox()
         Me.chkNISDateTime = New System.Windows.Forms.CheckBox()
-        Me.chkOption01 = New System.Windows.Forms.CheckBox()
-        Me.chkOption02 = New System.Windows.Forms.CheckBox()
-        Me.chkOption03 = New System.Windows.Forms.CheckBox()
-        Me.chkOption04 = New System.Windows.Forms.CheckBox()
-        Me.chkOption05 = New System.Windows.Forms.CheckBox()
-        Me.chkOption06 = New System.Windows.Forms.CheckBox()
-        Me.chkOption07 = New System.Windows.Forms.CheckBox()
-        Me.chkOption08 = New System.Windows.Forms.CheckBox()
-        Me.chkOption09 = New System.Windows.Forms.CheckBox()
         Me.chkOption1 = New System.Windows.Forms.CheckBox()
-        Me.chkOption10 = New System.Windows.Forms.CheckBox()
-        Me.chkOption11 = New System.Windows.Forms.CheckBox()
-        Me.chkOption12 = New System.Windows.Forms.CheckBox()
-        Me.chkOption13 = New System.Windows.Forms.CheckBox()
-        Me.chkOption14 = New System.Windows.Forms.CheckBox()
-        Me.chkOption15 = New System.Windows.Forms.CheckBox()
-        Me.chkOption16 = New System.Windows.Forms.CheckBox()
-        Me.chkOption17 = New System.Windows.Forms.CheckBox()
-        Me.chkOption18 = New System.Windows.Forms.CheckBox()
-        Me.chkOption19 = New System.Windows.Forms.CheckBox()
         Me.chkOption2 = New System.Windows.Forms.CheckBox()
-        Me.chkOption20 = New System.Windows.Forms.CheckBox()
-        Me.chkOption21 = New System.Windows.Forms.CheckBox()
-        Me.chkOption22 = New System.Windows.Forms.CheckBox()
-        Me.chkOption23 = New System.Windows.Forms.CheckBox()
-        Me.chkOption24 = New System.Windows.Forms.CheckBox()
-        Me.chkOption25 = New System.Windows.Forms.CheckBox()
-        Me.chkOption26 = New System.Windows.Forms.CheckBox()
-        Me.chkOption27 = New System.Windows.Forms.CheckBox()
-        Me.chkOption28 = New System.Windows.Forms.CheckBox()
-        Me.chkOption29 = New System.Windows.Forms.CheckBox()
         Me.chkOption3 = New System.Windows.Forms.CheckBox()
-        Me.chkOption30 = New System.Windows.Forms.CheckBox()
-        Me.chkOption31 = New System.Windows.Forms.CheckBox()
-        Me.chkOption32 = New System.Windows.Forms.CheckBox()
-        Me.chkOption33 = New System.Windows.Forms.CheckBox()
-        Me.chkOption34 = New System.Windows.Forms.CheckBox()
-        Me.chkOption35 = New System.Windows.Forms.CheckBox()
         Me.chkOption4 = New System.Windows.Forms.CheckBox()
         Me.chkOption5 = New System.Windows.Forms.CheckBox()
         Me.chkOption6 = New System.Windows.Forms.CheckBox()
@@ -335,46 +284,11 @@ Partial Class frmCompanySetup
         Me.TextBox15 = New System.Windows.Forms.TextBox()
         Me.TextBox9 = New System.Windows.Forms.TextBox()
         Me.txtCollectionSettings = New System.Windows.Forms.TextBox()
-        Me.txtCompanyName = New System.Windows.Forms.TextBox()
         Me.txtDefaultMessage = New System.Windows.Forms.TextBox()
         Me.txtDetail1 = New System.Windows.Forms.TextBox()
         Me.txtDetail2 = New System.Windows.Forms.TextBox()
         Me.txtDetail3 = New System.Windows.Forms.TextBox()
         Me.txtDetail4 = New System.Windows.Forms.TextBox()
-        Me.txtField01 = New System.Windows.Forms.TextBox()
-        Me.txtField02 = New System.Windows.Forms.TextBox()
-        Me.txtField03 = New System.Windows.Forms.TextBox()
-        Me.txtField04 = New System.Windows.Forms.TextBox()
-        Me.txtField05 = New System.Windows.Forms.TextBox()
-        Me.txtField06 = New System.Windows.Forms.TextBox()
-        Me.txtField07 = New System.Windows.Forms.TextBox()
-        Me.txtField08 = New System.Windows.Forms.TextBox()
-        Me.txtField09 = New System.Windows.Forms.TextBox()
-        Me.txtField10 = New System.Windows.Forms.TextBox()
-        Me.txtField11 = New System.Windows.Forms.TextBox()
-        Me.txtField12 = New System.Windows.Forms.TextBox()
-        Me.txtField13 = New System.Windows.Forms.TextBox()
-        Me.txtField14 = New System.Windows.Forms.TextBox()
-        Me.txtField15 = New System.Windows.Forms.TextBox()
-        Me.txtField16 = New System.Windows.Forms.TextBox()
-        Me.txtField17 = New System.Windows.Forms.TextBox()
-        Me.txtField18 = New System.Windows.Forms.TextBox()
-        Me.txtField19 = New System.Windows.Forms.TextBox()
-        Me.txtField20 = New System.Windows.Forms.TextBox()
-        Me.txtField21 = New System.Windows.Forms.TextBox()
-        Me.txtField22 = New System.Windows.Forms.TextBox()
-        Me.txtField23 = New System.Windows.Forms.TextBox()
-        Me.txtField24 = New System.Windows.Forms.TextBox()
-        Me.txtField25 = New System.Windows.Forms.TextBox()
-        Me.txtField26 = New System.Windows.Forms.TextBox()
-        Me.txtField27 = New System.Windows.Forms.TextBox()
-        Me.txtField28 = New System.Windows.Forms.TextBox()
-        Me.txtField29 = New System.Windows.Forms.TextBox()
-        Me.txtField30 = New System.Windows.Forms.TextBox()
-        Me.txtField31 = New System.Windows.Forms.TextBox()
-        Me.txtField32 = New System.Windows.Forms.TextBox()
-        Me.txtField33 = New System.Windows.Forms.TextBox()
-        Me.txtField34 = New System.Windows.Forms.TextBox()
         Me.txtValue1 = New System.Windows.Forms.TextBox()
         Me.txtValue10 = New System.Windows.Forms.TextBox()
         Me.txtValue11 = New System.Windows.Forms.TextBox()
@@ -409,8 +323,127 @@ Partial Class frmCompanySetup
         Me.txtValue7 = New System.Windows.Forms.TextBox()
         Me.txtValue8 = New System.Windows.Forms.TextBox()
         Me.txtValue9 = New System.Windows.Forms.TextBox()
+        ' One control per field: the names the load and the name check use are set to the boxes the save reads.
+        Me.txtField01 = Me.txtValue1
+        Me.txtField02 = Me.txtValue2
+        Me.txtField03 = Me.txtValue3
+        Me.txtField04 = Me.txtValue4
+        Me.txtField05 = Me.txtValue5
+        Me.txtField06 = Me.txtValue6
+        Me.txtField07 = Me.txtValue7
+        Me.txtField08 = Me.txtValue8
+        Me.txtField09 = Me.txtValue9
+        Me.txtField10 = Me.txtValue10
+        Me.txtField11 = Me.txtValue11
+        Me.txtField12 = Me.txtValue12
+        Me.txtField13 = Me.txtValue13
+        Me.txtField14 = Me.txtValue14
+        Me.txtField15 = Me.txtValue15
+        Me.txtField16 = Me.txtValue16
+        Me.txtField17 = Me.txtValue17
+        Me.txtField18 = Me.txtValue18
+        Me.txtField19 = Me.txtValue19
+        Me.txtField20 = Me.txtValue20
+        Me.txtField21 = Me.txtValue21
+        Me.txtField22 = Me.txtValue22
+        Me.txtField23 = Me.txtValue23
+        Me.txtField24 = Me.txtValue24
+        Me.txtField25 = Me.txtValue25
+        Me.txtField26 = Me.txtValue26
+        Me.txtField27 = Me.txtValue27
+        Me.txtField28 = Me.txtValue28
+        Me.txtField29 = Me.txtValue29
+        Me.txtField30 = Me.txtValue30
+        Me.txtField31 = Me.txtValue31
+        Me.txtField32 = Me.txtValue32
+        Me.txtField33 = Me.txtValue33
+        Me.txtField34 = Me.txtValue34
+        Me.chkOption01 = Me.chkOption1
+        Me.chkOption02 = Me.chkOption2
+        Me.chkOption03 = Me.chkOption3
+        Me.chkOption04 = Me.chkOption4
+        Me.chkOption05 = Me.chkOption5
+        Me.chkOption06 = Me.chkOption6
+        Me.chkOption07 = Me.chkOption7
+        Me.chkOption08 = Me.chkOption8
+        Me.chkOption09 = Me.chkOption9
+        Me.chkOption10 = Me.chkOption10
+        Me.chkOption11 = Me.chkOption11
+        Me.chkOption12 = Me.chkOption12
+        Me.chkOption13 = Me.chkOption13
+        Me.chkOption14 = Me.chkOption14
+        Me.chkOption15 = Me.chkOption15
+        Me.chkOption16 = Me.chkOption16
+        Me.chkOption17 = Me.chkOption17
+        Me.chkOption18 = Me.chkOption18
+        Me.chkOption19 = Me.chkOption19
+        Me.chkOption20 = Me.chkOption20
+        Me.chkOption21 = Me.chkOption21
+        Me.chkOption22 = Me.chkOption22
+        Me.chkOption23 = Me.chkOption23
+        Me.chkOption24 = Me.chkOption24
+        Me.chkOption25 = Me.chkOption25
+        Me.chkOption26 = Me.chkOption26
+        Me.chkOption27 = Me.chkOption27
+        Me.chkOption28 = Me.chkOption28
+        Me.chkOption29 = Me.chkOption29
+        Me.chkOption30 = Me.chkOption30
+        Me.chkOption31 = Me.chkOption31
+        Me.chkOption32 = Me.chkOption32
+        Me.chkOption33 = Me.chkOption33
+        Me.chkOption34 = Me.chkOption34
+        Me.chkOption35 = Me.chkOption35
+        Me.cboOption01 = Me.cmbIndex1
+        Me.cboOption02 = Me.cmbIndex2
+        Me.cboOption03 = Me.cmbIndex3
+        Me.cboOption04 = Me.cmbIndex4
+        Me.cboOption05 = Me.cmbIndex5
+        Me.cboOption06 = Me.cmbIndex6
+        Me.cboOption07 = Me.cmbIndex7
+        Me.cboOption08 = Me.cmbIndex8
+        Me.cboOption09 = Me.cmbIndex9
+        Me.cboOption10 = Me.cmbIndex10
+        Me.cboOption11 = Me.cmbIndex11
+        Me.cboOption12 = Me.cmbIndex12
+        Me.cboOption13 = Me.cmbIndex13
+        Me.cboOption14 = Me.cmbIndex14
+        Me.cboOption15 = Me.cmbIndex15
+        Me.cboField01 = Me.cboList1
+        Me.txtCompanyName = Me.txtValue1
+        Me.btnBrowse = New System.Windows.Forms.Button()
+        Me.btnDeleteImg = New System.Windows.Forms.Button()
+        Me.btnProvince = New System.Windows.Forms.Button()
+        Me.btnClose = New System.Windows.Forms.Button()
         Me.SetupFlowPanel.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'btnBrowse
+        '
+        Me.btnBrowse.Name = "btnBrowse"
+        Me.btnBrowse.AutoSize = True
+        Me.btnBrowse.Text = "Browse..."
+        Me.SetupFlowPanel.Controls.Add(Me.btnBrowse)
+        '
+        'btnDeleteImg
+        '
+        Me.btnDeleteImg.Name = "btnDeleteImg"
+        Me.btnDeleteImg.AutoSize = True
+        Me.btnDeleteImg.Text = "Delete image"
+        Me.SetupFlowPanel.Controls.Add(Me.btnDeleteImg)
+        '
+        'btnProvince
+        '
+        Me.btnProvince.Name = "btnProvince"
+        Me.btnProvince.AutoSize = True
+        Me.btnProvince.Text = "..."
+        Me.SetupFlowPanel.Controls.Add(Me.btnProvince)
+        '
+        'btnClose
+        '
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.AutoSize = True
+        Me.btnClose.Text = "Close"
+        Me.SetupFlowPanel.Controls.Add(Me.btnClose)
         '
         'btnSave
         '
@@ -430,12 +463,6 @@ Partial Class frmCompanySetup
         Me.cboDefaultMessageList.Name = "cboDefaultMessageList"
         Me.cboDefaultMessageList.Size = New System.Drawing.Size(160, 21)
         Me.SetupFlowPanel.Controls.Add(Me.cboDefaultMessageList)
-        '
-        'cboField01
-        '
-        Me.cboField01.Name = "cboField01"
-        Me.cboField01.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboField01)
         '
         'cboField02
         '
@@ -484,96 +511,6 @@ Partial Class frmCompanySetup
         Me.cboList3.Name = "cboList3"
         Me.cboList3.Size = New System.Drawing.Size(160, 21)
         Me.SetupFlowPanel.Controls.Add(Me.cboList3)
-        '
-        'cboOption01
-        '
-        Me.cboOption01.Name = "cboOption01"
-        Me.cboOption01.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption01)
-        '
-        'cboOption02
-        '
-        Me.cboOption02.Name = "cboOption02"
-        Me.cboOption02.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption02)
-        '
-        'cboOption03
-        '
-        Me.cboOption03.Name = "cboOption03"
-        Me.cboOption03.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption03)
-        '
-        'cboOption04
-        '
-        Me.cboOption04.Name = "cboOption04"
-        Me.cboOption04.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption04)
-        '
-        'cboOption05
-        '
-        Me.cboOption05.Name = "cboOption05"
-        Me.cboOption05.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption05)
-        '
-        'cboOption06
-        '
-        Me.cboOption06.Name = "cboOption06"
-        Me.cboOption06.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption06)
-        '
-        'cboOption07
-        '
-        Me.cboOption07.Name = "cboOption07"
-        Me.cboOption07.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption07)
-        '
-        'cboOption08
-        '
-        Me.cboOption08.Name = "cboOption08"
-        Me.cboOption08.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption08)
-        '
-        'cboOption09
-        '
-        Me.cboOption09.Name = "cboOption09"
-        Me.cboOption09.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption09)
-        '
-        'cboOption10
-        '
-        Me.cboOption10.Name = "cboOption10"
-        Me.cboOption10.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption10)
-        '
-        'cboOption11
-        '
-        Me.cboOption11.Name = "cboOption11"
-        Me.cboOption11.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption11)
-        '
-        'cboOption12
-        '
-        Me.cboOption12.Name = "cboOption12"
-        Me.cboOption12.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption12)
-        '
-        'cboOption13
-        '
-        Me.cboOption13.Name = "cboOption13"
-        Me.cboOption13.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption13)
-        '
-        'cboOption14
-        '
-        Me.cboOption14.Name = "cboOption14"
-        Me.cboOption14.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption14)
-        '
-        'cboOption15
-        '
-        Me.cboOption15.Name = "cboOption15"
-        Me.cboOption15.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.cboOption15)
         '
         'CheckBox1
         '
@@ -729,145 +666,12 @@ Partial Class frmCompanySetup
         Me.chkNISDateTime.Text = "chkNISDateTime"
         Me.SetupFlowPanel.Controls.Add(Me.chkNISDateTime)
         '
-        'chkOption01
-        '
-        Me.chkOption01.Name = "chkOption01"
-        Me.chkOption01.AutoSize = True
-        Me.chkOption01.Text = "chkOption01"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption01)
-        '
-        'chkOption02
-        '
-        Me.chkOption02.Name = "chkOption02"
-        Me.chkOption02.AutoSize = True
-        Me.chkOption02.Text = "chkOption02"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption02)
-        '
-        'chkOption03
-        '
-        Me.chkOption03.Name = "chkOption03"
-        Me.chkOption03.AutoSize = True
-        Me.chkOption03.Text = "chkOption03"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption03)
-        '
-        'chkOption04
-        '
-        Me.chkOption04.Name = "chkOption04"
-        Me.chkOption04.AutoSize = True
-        Me.chkOption04.Text = "chkOption04"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption04)
-        '
-        'chkOption05
-        '
-        Me.chkOption05.Name = "chkOption05"
-        Me.chkOption05.AutoSize = True
-        Me.chkOption05.Text = "chkOption05"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption05)
-        '
-        'chkOption06
-        '
-        Me.chkOption06.Name = "chkOption06"
-        Me.chkOption06.AutoSize = True
-        Me.chkOption06.Text = "chkOption06"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption06)
-        '
-        'chkOption07
-        '
-        Me.chkOption07.Name = "chkOption07"
-        Me.chkOption07.AutoSize = True
-        Me.chkOption07.Text = "chkOption07"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption07)
-        '
-        'chkOption08
-        '
-        Me.chkOption08.Name = "chkOption08"
-        Me.chkOption08.AutoSize = True
-        Me.chkOption08.Text = "chkOption08"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption08)
-        '
-        'chkOption09
-        '
-        Me.chkOption09.Name = "chkOption09"
-        Me.chkOption09.AutoSize = True
-        Me.chkOption09.Text = "chkOption09"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption09)
-        '
         'chkOption1
         '
         Me.chkOption1.Name = "chkOption1"
         Me.chkOption1.AutoSize = True
         Me.chkOption1.Text = "chkOption1"
         Me.SetupFlowPanel.Controls.Add(Me.chkOption1)
-        '
-        'chkOption10
-        '
-        Me.chkOption10.Name = "chkOption10"
-        Me.chkOption10.AutoSize = True
-        Me.chkOption10.Text = "chkOption10"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption10)
-        '
-        'chkOption11
-        '
-        Me.chkOption11.Name = "chkOption11"
-        Me.chkOption11.AutoSize = True
-        Me.chkOption11.Text = "chkOption11"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption11)
-        '
-        'chkOption12
-        '
-        Me.chkOption12.Name = "chkOption12"
-        Me.chkOption12.AutoSize = True
-        Me.chkOption12.Text = "chkOption12"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption12)
-        '
-        'chkOption13
-        '
-        Me.chkOption13.Name = "chkOption13"
-        Me.chkOption13.AutoSize = True
-        Me.chkOption13.Text = "chkOption13"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption13)
-        '
-        'chkOption14
-        '
-        Me.chkOption14.Name = "chkOption14"
-        Me.chkOption14.AutoSize = True
-        Me.chkOption14.Text = "chkOption14"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption14)
-        '
-        'chkOption15
-        '
-        Me.chkOption15.Name = "chkOption15"
-        Me.chkOption15.AutoSize = True
-        Me.chkOption15.Text = "chkOption15"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption15)
-        '
-        'chkOption16
-        '
-        Me.chkOption16.Name = "chkOption16"
-        Me.chkOption16.AutoSize = True
-        Me.chkOption16.Text = "chkOption16"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption16)
-        '
-        'chkOption17
-        '
-        Me.chkOption17.Name = "chkOption17"
-        Me.chkOption17.AutoSize = True
-        Me.chkOption17.Text = "chkOption17"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption17)
-        '
-        'chkOption18
-        '
-        Me.chkOption18.Name = "chkOption18"
-        Me.chkOption18.AutoSize = True
-        Me.chkOption18.Text = "chkOption18"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption18)
-        '
-        'chkOption19
-        '
-        Me.chkOption19.Name = "chkOption19"
-        Me.chkOption19.AutoSize = True
-        Me.chkOption19.Text = "chkOption19"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption19)
         '
         'chkOption2
         '
@@ -876,124 +680,12 @@ Partial Class frmCompanySetup
         Me.chkOption2.Text = "chkOption2"
         Me.SetupFlowPanel.Controls.Add(Me.chkOption2)
         '
-        'chkOption20
-        '
-        Me.chkOption20.Name = "chkOption20"
-        Me.chkOption20.AutoSize = True
-        Me.chkOption20.Text = "chkOption20"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption20)
-        '
-        'chkOption21
-        '
-        Me.chkOption21.Name = "chkOption21"
-        Me.chkOption21.AutoSize = True
-        Me.chkOption21.Text = "chkOption21"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption21)
-        '
-        'chkOption22
-        '
-        Me.chkOption22.Name = "chkOption22"
-        Me.chkOption22.AutoSize = True
-        Me.chkOption22.Text = "chkOption22"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption22)
-        '
-        'chkOption23
-        '
-        Me.chkOption23.Name = "chkOption23"
-        Me.chkOption23.AutoSize = True
-        Me.chkOption23.Text = "chkOption23"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption23)
-        '
-        'chkOption24
-        '
-        Me.chkOption24.Name = "chkOption24"
-        Me.chkOption24.AutoSize = True
-        Me.chkOption24.Text = "chkOption24"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption24)
-        '
-        'chkOption25
-        '
-        Me.chkOption25.Name = "chkOption25"
-        Me.chkOption25.AutoSize = True
-        Me.chkOption25.Text = "chkOption25"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption25)
-        '
-        'chkOption26
-        '
-        Me.chkOption26.Name = "chkOption26"
-        Me.chkOption26.AutoSize = True
-        Me.chkOption26.Text = "chkOption26"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption26)
-        '
-        'chkOption27
-        '
-        Me.chkOption27.Name = "chkOption27"
-        Me.chkOption27.AutoSize = True
-        Me.chkOption27.Text = "chkOption27"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption27)
-        '
-        'chkOption28
-        '
-        Me.chkOption28.Name = "chkOption28"
-        Me.chkOption28.AutoSize = True
-        Me.chkOption28.Text = "chkOption28"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption28)
-        '
-        'chkOption29
-        '
-        Me.chkOption29.Name = "chkOption29"
-        Me.chkOption29.AutoSize = True
-        Me.chkOption29.Text = "chkOption29"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption29)
-        '
         'chkOption3
         '
         Me.chkOption3.Name = "chkOption3"
         Me.chkOption3.AutoSize = True
         Me.chkOption3.Text = "chkOption3"
         Me.SetupFlowPanel.Controls.Add(Me.chkOption3)
-        '
-        'chkOption30
-        '
-        Me.chkOption30.Name = "chkOption30"
-        Me.chkOption30.AutoSize = True
-        Me.chkOption30.Text = "chkOption30"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption30)
-        '
-        'chkOption31
-        '
-        Me.chkOption31.Name = "chkOption31"
-        Me.chkOption31.AutoSize = True
-        Me.chkOption31.Text = "chkOption31"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption31)
-        '
-        'chkOption32
-        '
-        Me.chkOption32.Name = "chkOption32"
-        Me.chkOption32.AutoSize = True
-        Me.chkOption32.Text = "chkOption32"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption32)
-        '
-        'chkOption33
-        '
-        Me.chkOption33.Name = "chkOption33"
-        Me.chkOption33.AutoSize = True
-        Me.chkOption33.Text = "chkOption33"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption33)
-        '
-        'chkOption34
-        '
-        Me.chkOption34.Name = "chkOption34"
-        Me.chkOption34.AutoSize = True
-        Me.chkOption34.Text = "chkOption34"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption34)
-        '
-        'chkOption35
-        '
-        Me.chkOption35.Name = "chkOption35"
-        Me.chkOption35.AutoSize = True
-        Me.chkOption35.Text = "chkOption35"
-        Me.SetupFlowPanel.Controls.Add(Me.chkOption35)
         '
         'chkOption4
         '
@@ -1454,12 +1146,6 @@ Partial Class frmCompanySetup
         Me.txtCollectionSettings.Size = New System.Drawing.Size(160, 21)
         Me.SetupFlowPanel.Controls.Add(Me.txtCollectionSettings)
         '
-        'txtCompanyName
-        '
-        Me.txtCompanyName.Name = "txtCompanyName"
-        Me.txtCompanyName.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtCompanyName)
-        '
         'txtDefaultMessage
         '
         Me.txtDefaultMessage.Name = "txtDefaultMessage"
@@ -1489,210 +1175,6 @@ Partial Class frmCompanySetup
         Me.txtDetail4.Name = "txtDetail4"
         Me.txtDetail4.Size = New System.Drawing.Size(160, 21)
         Me.SetupFlowPanel.Controls.Add(Me.txtDetail4)
-        '
-        'txtField01
-        '
-        Me.txtField01.Name = "txtField01"
-        Me.txtField01.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField01)
-        '
-        'txtField02
-        '
-        Me.txtField02.Name = "txtField02"
-        Me.txtField02.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField02)
-        '
-        'txtField03
-        '
-        Me.txtField03.Name = "txtField03"
-        Me.txtField03.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField03)
-        '
-        'txtField04
-        '
-        Me.txtField04.Name = "txtField04"
-        Me.txtField04.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField04)
-        '
-        'txtField05
-        '
-        Me.txtField05.Name = "txtField05"
-        Me.txtField05.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField05)
-        '
-        'txtField06
-        '
-        Me.txtField06.Name = "txtField06"
-        Me.txtField06.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField06)
-        '
-        'txtField07
-        '
-        Me.txtField07.Name = "txtField07"
-        Me.txtField07.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField07)
-        '
-        'txtField08
-        '
-        Me.txtField08.Name = "txtField08"
-        Me.txtField08.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField08)
-        '
-        'txtField09
-        '
-        Me.txtField09.Name = "txtField09"
-        Me.txtField09.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField09)
-        '
-        'txtField10
-        '
-        Me.txtField10.Name = "txtField10"
-        Me.txtField10.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField10)
-        '
-        'txtField11
-        '
-        Me.txtField11.Name = "txtField11"
-        Me.txtField11.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField11)
-        '
-        'txtField12
-        '
-        Me.txtField12.Name = "txtField12"
-        Me.txtField12.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField12)
-        '
-        'txtField13
-        '
-        Me.txtField13.Name = "txtField13"
-        Me.txtField13.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField13)
-        '
-        'txtField14
-        '
-        Me.txtField14.Name = "txtField14"
-        Me.txtField14.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField14)
-        '
-        'txtField15
-        '
-        Me.txtField15.Name = "txtField15"
-        Me.txtField15.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField15)
-        '
-        'txtField16
-        '
-        Me.txtField16.Name = "txtField16"
-        Me.txtField16.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField16)
-        '
-        'txtField17
-        '
-        Me.txtField17.Name = "txtField17"
-        Me.txtField17.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField17)
-        '
-        'txtField18
-        '
-        Me.txtField18.Name = "txtField18"
-        Me.txtField18.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField18)
-        '
-        'txtField19
-        '
-        Me.txtField19.Name = "txtField19"
-        Me.txtField19.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField19)
-        '
-        'txtField20
-        '
-        Me.txtField20.Name = "txtField20"
-        Me.txtField20.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField20)
-        '
-        'txtField21
-        '
-        Me.txtField21.Name = "txtField21"
-        Me.txtField21.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField21)
-        '
-        'txtField22
-        '
-        Me.txtField22.Name = "txtField22"
-        Me.txtField22.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField22)
-        '
-        'txtField23
-        '
-        Me.txtField23.Name = "txtField23"
-        Me.txtField23.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField23)
-        '
-        'txtField24
-        '
-        Me.txtField24.Name = "txtField24"
-        Me.txtField24.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField24)
-        '
-        'txtField25
-        '
-        Me.txtField25.Name = "txtField25"
-        Me.txtField25.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField25)
-        '
-        'txtField26
-        '
-        Me.txtField26.Name = "txtField26"
-        Me.txtField26.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField26)
-        '
-        'txtField27
-        '
-        Me.txtField27.Name = "txtField27"
-        Me.txtField27.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField27)
-        '
-        'txtField28
-        '
-        Me.txtField28.Name = "txtField28"
-        Me.txtField28.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField28)
-        '
-        'txtField29
-        '
-        Me.txtField29.Name = "txtField29"
-        Me.txtField29.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField29)
-        '
-        'txtField30
-        '
-        Me.txtField30.Name = "txtField30"
-        Me.txtField30.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField30)
-        '
-        'txtField31
-        '
-        Me.txtField31.Name = "txtField31"
-        Me.txtField31.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField31)
-        '
-        'txtField32
-        '
-        Me.txtField32.Name = "txtField32"
-        Me.txtField32.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField32)
-        '
-        'txtField33
-        '
-        Me.txtField33.Name = "txtField33"
-        Me.txtField33.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField33)
-        '
-        'txtField34
-        '
-        Me.txtField34.Name = "txtField34"
-        Me.txtField34.Size = New System.Drawing.Size(160, 21)
-        Me.SetupFlowPanel.Controls.Add(Me.txtField34)
         '
         'txtValue1
         '
