@@ -30,7 +30,6 @@ Partial Class frmCustomer
     Friend WithEvents CloseItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents txtNameEnglish As System.Windows.Forms.TextBox
     Friend WithEvents txtAccountNumber As System.Windows.Forms.TextBox
-    Friend WithEvents txtNameEngl As System.Windows.Forms.TextBox
     Friend WithEvents txtNameArab As System.Windows.Forms.TextBox
     Friend WithEvents txtDetail1 As System.Windows.Forms.TextBox
     Friend WithEvents txtDetail2 As System.Windows.Forms.TextBox
@@ -100,7 +99,6 @@ Partial Class frmCustomer
         Me.chkStatus = New System.Windows.Forms.CheckBox()
         Me.txtNameEnglish = New System.Windows.Forms.TextBox()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.txtNameEngl = New System.Windows.Forms.TextBox()
         Me.txtNameArab = New System.Windows.Forms.TextBox()
         Me.txtDetail1 = New System.Windows.Forms.TextBox()
         Me.txtDetail2 = New System.Windows.Forms.TextBox()
@@ -149,7 +147,27 @@ Partial Class frmCustomer
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.EditPanel.SuspendLayout()
         Me.GridMenu.SuspendLayout()
+        Me.MetroToolbar1 = New DevComponents.DotNetBar.Metro.MetroToolbar()
+        Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
+        Me.itemPrint = New DevComponents.DotNetBar.ButtonItem()
         Me.SuspendLayout()
+        '
+        'MetroToolbar1
+        '
+        Me.MetroToolbar1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemExportXLS, Me.itemPrint})
+        Me.MetroToolbar1.Name = "MetroToolbar1"
+        Me.MetroToolbar1.Size = New System.Drawing.Size(1000, 40)
+        '
+        'itemExportXLS
+        '
+        Me.itemExportXLS.Name = "itemExportXLS"
+        Me.itemExportXLS.Text = "Excel"
+        '
+        'itemPrint
+        '
+        Me.itemPrint.Name = "itemPrint"
+        Me.itemPrint.Text = "PDF"
         '
         'EditPanel
         '
@@ -170,7 +188,6 @@ Partial Class frmCustomer
         Me.EditPanel.Controls.Add(Me.chkStatus)
         Me.EditPanel.Controls.Add(Me.txtNameEnglish)
         Me.EditPanel.Controls.Add(Me.txtAccountNumber)
-        Me.EditPanel.Controls.Add(Me.txtNameEngl)
         Me.EditPanel.Controls.Add(Me.txtNameArab)
         Me.EditPanel.Controls.Add(Me.txtDetail1)
         Me.EditPanel.Controls.Add(Me.txtDetail2)
@@ -281,11 +298,6 @@ Partial Class frmCustomer
         '
         Me.txtAccountNumber.Name = "txtAccountNumber"
         Me.txtAccountNumber.Size = New System.Drawing.Size(120, 22)
-        '
-        'txtNameEngl
-        '
-        Me.txtNameEngl.Name = "txtNameEngl"
-        Me.txtNameEngl.Size = New System.Drawing.Size(120, 22)
         '
         'txtNameArab
         '
@@ -513,6 +525,7 @@ Partial Class frmCustomer
         '
         Me.ClientSize = New System.Drawing.Size(1000, 640)
         Me.Controls.Add(Me.dgvData)
+        Me.Controls.Add(Me.MetroToolbar1)
         Me.Controls.Add(Me.FINavigator)
         Me.Controls.Add(Me.lblRecordCount)
         Me.Controls.Add(Me.EditPanel)

@@ -128,6 +128,46 @@ Public Class PeopleTests
         Assert.True(employees.IsDisposed)
     End Sub
 
+    Private Function OpenedEmployeeWindow() As frmEmployee
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
+        WindowActions.ClickTile("EMPLOYEE")
+        Return Application.OpenForms.OfType(Of frmEmployee)().Single()
+    End Function
+
+    <Fact>
+    Public Sub FilterAsksForThePeriodAndKeepsTheListWhenNoneIsChosen()
+        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        Dim list As Object = employees.gridEmployee.DataSource
+        ' The period dialog is the dialogs' part; here a plain window, closed unanswered.
+        ReportContext.ActiveDocument.Instance = New Form() With {.Text = "period"}
+        DatabaseModule.IsInitialized = False
+
+        Using answers As New ModalAnswers(False)
+            employees.btnFilter.PerformClick()
+            Assert.Equal({"Form"}, answers.Shown)
+        End Using
+        Assert.Same(list, employees.gridEmployee.DataSource)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheFocusedEmployeeOnceConfirmed()
+        _db.DoSQL("CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY, Name TEXT)")
+        _db.DoSQL("INSERT INTO Employees VALUES (4, 'Ann')")
+        _db.DoSQL("INSERT INTO Employees VALUES (9, 'Bee')")
+        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        _db.DataSetBound("SELECT * FROM Employees ORDER BY EmployeeID", "Employees", employees.gridEmployee)
+        employees.viewEmployee.FocusedRowHandle = 1
+
+        ' The list's reload after the delete runs the list's hidden SQL and stops there.
+        Using New ModalAnswers() With {.PressYes = True}
+            Record.Exception(Sub() WindowActions.Click(employees.MetroToolbar, employees.btnDelete))
+        End Using
+
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM Employees WHERE EmployeeID = 4"))
+        Assert.Equal(0L, _db.RecordCount("SELECT * FROM Employees WHERE EmployeeID = 9"))
+    End Sub
+
     <Fact>
     Public Sub EnterInTheEmployeePhoneAndMobileBoxesIsSwallowed()
         Using window As New frmEmployee()
@@ -177,6 +217,62 @@ Public Class PeopleTests
         Assert.Equal("S02", DatabaseModule.UserName)
         Assert.Equal(DialogResult.OK, window.DialogResult)
         Assert.True(window.IsDisposed)
+    End Sub
+
+    Private Function OpenedSupplierWindow() As frmSupplier
+        _db.DoSQL("CREATE TABLE tblSupplier (SupplierID TEXT, SupplierName TEXT, Address TEXT, Address2 TEXT, Address3 TEXT, Phone TEXT, Fax TEXT, Contact TEXT, Mobile TEXT, Email TEXT)")
+        _db.DoSQL("INSERT INTO tblSupplier VALUES ('S01', 'Anan', '1 Road', 'Soi 2', 'Bangkok', '021', '022', 'Ann', '081', 'a@x.th')")
+        _db.DoSQL("INSERT INTO tblSupplier VALUES ('S02', 'Boon', '', '', '', '', '', '', '', '')")
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar1, main.itemSupplier)
+        Dim window As frmSupplier = Application.OpenForms.OfType(Of frmSupplier)().Single()
+        window.dgvData.DataSource = DBManager.GetDataTable("SELECT * FROM tblSupplier")
+        Return window
+    End Function
+
+    <Fact>
+    Public Sub EditPutsTheFocusedSupplierInTheUnlockedBoxesAndSaveUpdatesItsRow()
+        Dim window As frmSupplier = OpenedSupplierWindow()
+        window.GridView1.FocusedRowHandle = 0
+
+        WindowActions.Click(window.MetroToolbar1, window.itemEdit)
+        Assert.Equal({"S01", "Anan", "a@x.th"}, {window.txtSupplierID.Text, window.txtSupplierName.Text, window.txtEmail.Text})
+        Assert.True(window.ItemSave.Enabled)
+        window.txtEmail.Text = "ann@x.th"
+        WindowActions.Click(window.MetroToolbar1, window.ItemSave)
+
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM tblSupplier WHERE SupplierID = 'S01' AND SupplierName = 'Anan' AND Email = 'ann@x.th'"))
+        Assert.Equal(2L, _db.RecordCount("SELECT * FROM tblSupplier"))
+    End Sub
+
+    <Fact>
+    Public Sub AddEmptiesAndUnlocksTheBoxesForANewSupplier()
+        Dim window As frmSupplier = OpenedSupplierWindow()
+        window.GridView1.FocusedRowHandle = 0
+        WindowActions.Click(window.MetroToolbar1, window.itemEdit)
+
+        WindowActions.Click(window.MetroToolbar1, window.itemAdd)
+
+        Assert.Equal("", window.txtSupplierID.Text & window.txtSupplierName.Text & window.txtEmail.Text)
+        Assert.True(window.GroupBox1.Enabled)
+        Assert.True(window.ItemSave.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub DisplayAsksForTheTextToFindInTheFocusedColumnAndAnEmptyAnswerListsEverySupplier()
+        Dim window As frmSupplier = OpenedSupplierWindow()
+        window.dgvData.DataSource = DBManager.GetDataTable("SELECT * FROM tblSupplier WHERE SupplierID = 'S01'")
+        ' The user clicks a name cell; the load's column setup hides the columns here.
+        window.GridView1.Columns(1).Visible = True
+        Dim cells As DataGridView = window.dgvData.Controls.OfType(Of DataGridView)().Single()
+        cells.CurrentCell = cells.Rows(0).Cells(0)
+
+        Using answers As New ModalAnswers(False)
+            WindowActions.Click(window.MetroToolbar1, window.itemDisplay)
+            Assert.Single(answers.Shown)
+        End Using
+
+        Assert.Equal(2, window.GridView1.RowCount)
     End Sub
 
     <Theory>
@@ -331,6 +427,8 @@ Friend NotInheritable Class ModalAnswers
     Private ReadOnly _timer As New Timer() With {.Interval = 50}
     Private ReadOnly _pressOK As Boolean
     Friend ReadOnly Shown As New List(Of String)
+    ''' <summary>Answers a Yes/No question with Yes instead of closing it.</summary>
+    Friend PressYes As Boolean
 
     Friend Sub New(Optional ByVal pressOK As Boolean = True)
         _pressOK = pressOK
@@ -342,7 +440,7 @@ Friend NotInheritable Class ModalAnswers
         For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
             Dim text As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Shown.Add(If(text Is Nothing, box.GetType().Name, CStr(text.GetValue(box))))
-            Dim ok As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK")
+            Dim ok As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK" OrElse (PressYes AndAlso b.Text.Replace("&", "") = "Yes"))
             If _pressOK AndAlso ok IsNot Nothing Then ok.PerformClick() Else box.Close()
         Next
     End Sub
