@@ -2,8 +2,8 @@
 -- this script. It holds the tables and columns that the program's plain SQL and plain column
 -- reads name, one CREATE TABLE per table; a window that names more adds them here.
 
--- frmCustomer's price list query (Customer, CustomerPrice, Unit, Product).
-CREATE TABLE Customer (customerid INTEGER PRIMARY KEY);
+-- frmCustomer's price list query (Customer, CustomerPrice, Unit, Product) and its Apply (Name, CUFM_CODE).
+CREATE TABLE Customer (customerid INTEGER PRIMARY KEY, Name VARCHAR(255), CUFM_CODE VARCHAR(50));
 CREATE TABLE CustomerPrice (CustomerPriceID INTEGER PRIMARY KEY, customerid INTEGER, productID INTEGER, unitId INTEGER, displayUnit INTEGER, CustomerPrice DOUBLE, unitContent DOUBLE, fromqty DOUBLE, Toqty DOUBLE, ManualAmount DOUBLE, IsDeleted BIT);
 CREATE TABLE Unit (unitId INTEGER PRIMARY KEY, unitname VARCHAR(50));
 CREATE TABLE Product (ProductID INTEGER PRIMARY KEY, ProductName VARCHAR(255), ManualAddingProductNamer VARCHAR(255), ManualQtyProductNama VARCHAR(255), IsDiscontinued BIT, IsDeleted BIT);
@@ -57,3 +57,6 @@ CREATE TABLE TBLINVOICES (ID INTEGER PRIMARY KEY, Barcode VARCHAR(50), PaymentTe
 CREATE TABLE TBLBUSINESSPARTNER (ID INTEGER PRIMARY KEY, CreditLimit DOUBLE, CompanyName VARCHAR(255));
 CREATE TABLE CURRENCIES (ID INTEGER PRIMARY KEY, CurrencyShortName VARCHAR(10));
 CREATE TABLE TAXDOCUMENTS (ID INTEGER PRIMARY KEY, DocumentDescription VARCHAR(255));
+
+-- frmEmployee's delete (its own queries name the employee table only in hidden strings).
+CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY);
