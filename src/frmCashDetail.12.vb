@@ -242,6 +242,7 @@ Partial Public Class frmCashDetail
             Next
 
             DatabaseModule.LongValue = _savedId
+            ReportContext.ActiveDocument.Instance = My.Forms.frmMessage
             MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
             DatabaseModule.IsLocked = ResourceReader.ReadInt32(12908) <> 0
             _hasPendingChanges = ResourceReader.ReadInt32(12912) <> 0

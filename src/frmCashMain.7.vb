@@ -8,6 +8,7 @@ Partial Public Class frmCashMain
     Inherits System.Windows.Forms.Form
 
     Private Sub OnCalculateSummaryClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmCalendar
         Dim rst As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
         Dim firstItem, secondItem As GridGroupSummaryItem
         Dim bFlag As Boolean = (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(15688))
@@ -133,6 +134,7 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub OnResetClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmCalendar
         Dim rst As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
 
         ' Reloading happens only when the database check does not match; otherwise the prompt

@@ -53,6 +53,7 @@ Partial Public Class frmCashToInvoice
             Support.ServiceChargeHolder.Invoke(detailForm, Support.ConstantTable.ReadInt32(18448) <> 0)
             detailForm = Support.InvoiceDetailFormHolder.EmptyInvoice
         Else
+            Support.ReportContext.ActiveDocument.Instance = My.Forms.frmMessage
             Dim dialogAnswer As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.Instance)
             ' This form closes before the new detail screen is parented, docked and shown.
             Support.SelfHolder089.Call()

@@ -2,12 +2,16 @@ Namespace Global.Support
 Partial Friend NotInheritable Class ReportContext
     Partial Friend NotInheritable Class OpenWindows
         ''' <summary>
-        ''' The message windows that the company setup shows before it saves (Prompt) and after it
-        ''' saved (Message). Neither is part of this source: each is Nothing until the program sets
-        ''' one.
+        ''' The master list window that the company setup opens to edit a combo box's list (Prompt)
+        ''' and the message window that a window shows after it saved (Message).
         ''' </summary>
         Friend Property Prompt As Form
-        Friend Property Message As Form
+
+        Friend ReadOnly Property Message As Form
+            Get
+                Return Global.BelriRia.My.MyProject.Forms.frmMessage
+            End Get
+        End Property
     End Class
 End Class
 End Namespace

@@ -133,6 +133,7 @@ Partial Public Class frmCustomer
             If ans = ConstantTable.GetValue(39056) Then
                 cmd = DayHolder.Execute(StringTable2.GetString(74594), SlotHolder009.Execute(lngCoId))
                 If ZincHolder.Invoke(_dataBase, cmd) Then
+                    ReportContext.ActiveDocument.MessageForm = My.Forms.frmMessage
                     MeterHolder.Invoke(ReportContext.ActiveDocument.MessageForm)
                 End If
                 ' After a confirmed attempt the controls are reset whether or not the command

@@ -8,6 +8,7 @@ Partial Public Class frmInvBillMain
 
     Private Sub ConfigureGroupSummaries(sender As Object, e As EventArgs) Handles btnItemGroupDateInvoice.Click
 
+        ReportContext.ActiveDocument.Instance = My.Forms.frmCalendar
         Dim msg As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         Dim item As GridGroupSummaryItem
         Dim item1 As GridGroupSummaryItem

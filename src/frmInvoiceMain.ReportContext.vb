@@ -11,8 +11,8 @@ Partial Friend NotInheritable Class ReportContext
         End Property
         ''' <summary>
         ''' The names the invoice list's pieces use for the invoice window (DetailForm), the main window
-        ''' (HostForm) and the message window it shows before it rebuilds its grid (ConfirmDialog,
-        ''' SummaryDialog, DocType: the one that ConfirmPrompt holds).
+        ''' (HostForm), the date range window it shows before it rebuilds its grid (ConfirmDialog,
+        ''' SummaryDialog) and the window DocType names (the one that ConfirmPrompt holds).
         ''' </summary>
         Friend ReadOnly Property DetailForm As Global.BelriRia.frmInvoiceDetail
             Get
@@ -28,13 +28,13 @@ Partial Friend NotInheritable Class ReportContext
 
         Friend ReadOnly Property ConfirmDialog As Form
             Get
-                Return ConfirmPrompt
+                Return Global.BelriRia.My.MyProject.Forms.frmCalendar
             End Get
         End Property
 
         Friend ReadOnly Property SummaryDialog As Form
             Get
-                Return ConfirmPrompt
+                Return Global.BelriRia.My.MyProject.Forms.frmCalendar
             End Get
         End Property
 

@@ -114,6 +114,7 @@ Partial Public Class frmProduct
             If answer = ResourceReader.ReadInt32(91404) Then
                 query = StringTable2.GetString(202898) & CStr(productId)
                 If _database.ExecuteQuery(query) Then
+                    ReportContext.ActiveDocument.MessageForm = My.Forms.frmMessage
                     ReportContext.ActiveDocument.MessageForm.ShowDialog()
                     ' Lets pending window messages run once the dialog closes.
                     Application.DoEvents()

@@ -2,13 +2,19 @@ Namespace Global.Support
 Partial Friend NotInheritable Class ReportContext
     Partial Friend NotInheritable Class OpenWindows
         ''' <summary>
-        ''' The message window that a window shows after it saved a record (SavedMessage) or deleted
-        ''' one (MessageForm), and the master list window that edits a combo box's list
-        ''' (ObjDisplayMsg). None of them is part of this source: each is Nothing until the program
-        ''' sets one.
+        ''' The message window that a window shows after it saved a record (SavedMessage), the
+        ''' master list window that edits a combo box's list (ObjDisplayMsg), and the window that a
+        ''' caller sets just before it shows it under MessageForm (the message window after a
+        ''' delete, the master list window from a grid's list cell).
         ''' </summary>
-        Friend Property SavedMessage As Form
+        Friend ReadOnly Property SavedMessage As Form
+            Get
+                Return Global.BelriRia.My.MyProject.Forms.frmMessage
+            End Get
+        End Property
+
         Friend Property MessageForm As Form
+
         Friend Property ObjDisplayMsg As Form
 
         ''' <summary>

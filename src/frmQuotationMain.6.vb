@@ -107,6 +107,7 @@ Partial Public Class frmQuotationMain
     End Sub
 
     Private Sub OnConfigureGroupSummary(sender As Object, e As EventArgs)
+        ReportContext.ActiveDocument.Instance = My.Forms.frmCalendar
         Dim result As System.Windows.Forms.DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         Dim summaryItem As GridGroupSummaryItem
         Dim footerItem As GridGroupSummaryItem

@@ -38,6 +38,7 @@ Partial Public Class frmQuotationMain
                         If _database.RunSQL(sql) Then
                             sql = Support.StringTable2.GetString(219809) & CStr(quotationNo)
                             _database.RunSQL(sql)
+                            Support.ReportContext.ActiveDocument.MessageForm = My.Forms.frmMessage
                             Support.ReportContext.ActiveDocument.MessageForm.ShowDialog()
                         End If
                         ' This runs whether or not the first statement succeeded, so the grid

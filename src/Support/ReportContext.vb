@@ -10,8 +10,9 @@ Friend NotInheritable Class ReportContext
 
     Partial Friend NotInheritable Class OpenWindows
         ''' <summary>
-        ''' The dialog window that a window opens next (Instance) and the document that a report reads
-        ''' (Current): each is Nothing until the program sets one.
+        ''' The dialog window that a window opens next (Instance: the caller sets it just before it
+        ''' shows it, for it names a different window at each caller) and the document that a report
+        ''' reads (Current): each is Nothing until the program sets one.
         ''' </summary>
         Friend Property Instance As Form
         Friend Property Current As Object
