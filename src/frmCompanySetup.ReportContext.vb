@@ -5,7 +5,11 @@ Partial Friend NotInheritable Class ReportContext
         ''' The master list window that the company setup opens to edit a combo box's list (Prompt)
         ''' and the message window that a window shows after it saved (Message).
         ''' </summary>
-        Friend Property Prompt As Form
+        Friend ReadOnly Property Prompt As Form
+            Get
+                Return Global.BelriRia.My.MyProject.Forms.frmManageDetail
+            End Get
+        End Property
 
         Friend ReadOnly Property Message As Form
             Get

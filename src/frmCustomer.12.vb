@@ -37,6 +37,7 @@ Partial Public Class frmCustomer
 
     Private Sub frmCustomer_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
         DatabaseModule.Caption = "Customer Group"
+        frmCustomerGroup = My.Forms.frmManageDetail
         Dim j As DialogResult = frmCustomerGroup.ShowDialog()
         If DatabaseModule.IsReaderOpen Then
             Dim strCriteria As String

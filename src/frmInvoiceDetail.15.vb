@@ -18,6 +18,7 @@ Partial Public Class frmInvoiceDetail
                 Holder043.Invoke(txtItemCode)
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(35925)
+                ReportContext.ActiveDocument.MessageForm = My.Forms.frmManageDetail
                 MeterHolder.Invoke(ReportContext.ActiveDocument.MessageForm)
         End Select
     End Sub

@@ -106,6 +106,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles _saveButton.Click
         DatabaseModule.Caption = StringTable2.GetString(24949)
         ' The party list is reloaded only if the reader is still open after the confirm form.
+        ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmManageDetail
         MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
         If DatabaseModule.IsReaderOpen Then
             Dim filter As String

@@ -1,3 +1,5 @@
+Imports Support
+
 Partial Public Class frmManageDetail
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -26,7 +28,7 @@ Partial Public Class frmManageDetail
     ''' The (sender, e) parameter list differs from the base OnFormClosed(e), so this is a separate
     ''' method and base event raising is untouched.
     ''' </summary>
-    Private Overloads Sub OnFormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Overloads Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Drops the open-window list's reference to this form; while the list holds it, the form
         ' cannot be collected.
         ActiveFormList.Remove(Me)
@@ -36,7 +38,7 @@ Partial Public Class frmManageDetail
     ''' <summary>
     ''' Keys other than these six are ignored, and the key event args go unchanged to each action.
     ''' </summary>
-    Private Sub OnManageKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnManageKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F2
                 HandleClearClick(sender, e)

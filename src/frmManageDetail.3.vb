@@ -4,7 +4,7 @@ Partial Public Class frmManageDetail
    Inherits DevExpress.XtraEditors.XtraForm
 
 
-   Private Sub frmManageDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub frmManageDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
       ' The font family name here is the same one used for the grid font in ConfigureGridView, so
       ' the form and grid change together.
@@ -112,7 +112,7 @@ Partial Public Class frmManageDetail
       End If
    End Sub
 
-   Private Sub HandleInputKeyPress(ByVal vSender As Object, ByVal e As KeyPressEventArgs)
+   Private Sub HandleInputKeyPress(ByVal vSender As Object, ByVal e As KeyPressEventArgs) Handles txtCode.KeyPress
 
       ' Or always runs both tests on the search text. If either one reports it empty, nothing
       ' happens and the key is left to the box.

@@ -15,7 +15,11 @@ Partial Friend NotInheritable Class ReportContext
 
         Friend Property MessageForm As Form
 
-        Friend Property ObjDisplayMsg As Form
+        Friend ReadOnly Property ObjDisplayMsg As Form
+            Get
+                Return Global.BelriRia.My.MyProject.Forms.frmManageDetail
+            End Get
+        End Property
 
         ''' <summary>
         ''' The product window.

@@ -89,6 +89,7 @@ Partial Public Class frmQuotationDetail
                 ' The caption is set before the report call, so it is in place by the time the
                 ' report opens.
                 DatabaseModule.Caption = StringTable2.GetString(75262)
+                ReportContext.ActiveDocument.Instance = My.Forms.frmManageDetail
                 MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         End Select
     End Sub

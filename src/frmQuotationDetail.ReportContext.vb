@@ -21,11 +21,11 @@ Partial Friend NotInheritable Class ReportContext
         End Property
 
         ''' <summary>
-        ''' The dialog that the quotation window opens next (Instance), under the name it calls it by.
+        ''' The master list window that the quotation window opens to edit a combo box's list.
         ''' </summary>
         Friend ReadOnly Property QueryDialog As Form
             Get
-                Return Instance
+                Return Global.BelriRia.My.MyProject.Forms.frmManageDetail
             End Get
         End Property
 

@@ -36,6 +36,7 @@ Partial Public Class frmReceivedDetail
 
     Private Sub OnLoadComboData(sender As Object, e As EventArgs)
         DatabaseModule.Caption = StringTable2.GetString(24949)
+        ReportContext.ActiveDocument.Instance = My.Forms.frmManageDetail
         Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         ' If the reader is not open after MeterHolder runs, nothing is loaded and the combo is
         ' left as it was.

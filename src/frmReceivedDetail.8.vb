@@ -73,6 +73,7 @@ Partial Public Class frmReceivedDetail
 
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(237274)
+                Support.ReportContext.ActiveDocument.MessageForm = My.Forms.frmManageDetail
                 Dim result As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.MessageForm)
 
         End Select

@@ -17,5 +17,9 @@ Friend NotInheritable Class ExtraCharges
     Friend Shared Sub Apply(ByVal control As Control, ByVal value As Boolean)
         Invoke(control, value)
     End Sub
+
+    Friend Shared Sub Apply(ByVal item As DevComponents.DotNetBar.BaseItem, ByVal value As Boolean)
+        Invoke(item, value)
+    End Sub
 End Class
 End Namespace
