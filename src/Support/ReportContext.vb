@@ -10,9 +10,9 @@ Friend NotInheritable Class ReportContext
 
     Partial Friend NotInheritable Class OpenWindows
         ''' <summary>
-        ''' The dialog window that a window opens next (Instance), Nothing until the program sets
-        ''' one, and the document that a report reads (Current): the invoice window sets itself
-        ''' before it prints a receipt.
+        ''' The dialog window that a window opens next (Instance: the caller sets it just before it
+        ''' shows it, for it names a different window at each caller) and the document that a report
+        ''' reads (Current): the invoice window sets itself before it prints a receipt.
         ''' </summary>
         Friend Property Instance As Form
         Friend Property Current As Object

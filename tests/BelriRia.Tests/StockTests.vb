@@ -19,7 +19,6 @@ Public Class StockTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ReportContext.ActiveDocument.OptionsDialog = Nothing
         WindowActions.CloseAll()
         AppFlags.IsQuietMode = _quiet
         RemoveHandler Application.ThreadException, _onError
@@ -81,14 +80,12 @@ Public Class StockTests
     End Sub
 
     <Fact>
-    Public Sub FilterShowsTheOptionsWindow()
+    Public Sub FilterShowsTheDateRangeWindow()
         Dim stock As frmStockMain = StockWindow()
-        Dim options As New Form()
-        ReportContext.ActiveDocument.OptionsDialog = options
 
-        Using answers As New ModalAnswers()
+        Using answers As New ModalAnswers(pressOK:=False)
             DirectCast(ToolbarItem(stock, stock.bni_Filter.Text), ToolStripSplitButton).PerformButtonClick()
-            Assert.Equal({NameOf(Form)}, answers.Shown.ToArray())
+            Assert.Equal({NameOf(frmCalendar)}, answers.Shown.ToArray())
         End Using
     End Sub
 
