@@ -22,7 +22,9 @@ Public Class DialogTests
     Public Sub Dispose() Implements IDisposable.Dispose
         WindowActions.CloseAll()
         DatabaseModule.IsInitialized = False
+        DatabaseModule.IsReaderOpen = False
         DatabaseModule.Caption = Nothing
+        DatabaseModule.SqlText = Nothing
         RemoveHandler Application.ThreadException, _onError
         DatabaseModule.Connection.Close()
         File.Delete(_path)
