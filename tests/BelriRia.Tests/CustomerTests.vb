@@ -30,12 +30,11 @@ Public Class CustomerTests
     End Sub
 
     ''' <summary>
-    ''' The customer window as the main window's Customer item opens it; the customer group dialog
-    ''' that its activation shows (the dialogs' part) is a window that closes itself here.
+    ''' The customer window as the main window's Customer item opens it; the customer group list
+    ''' that its activation shows is closed as the user would.
     ''' </summary>
     Friend Shared Function OpenedCustomerWindow(ByVal main As frmMain) As frmCustomer
         Dim window As frmCustomer = Global.BelriRia.My.MyProject.Forms.frmCustomer
-        window.frmCustomerGroup = New ClosingWindow()
         Using New ModalAnswers()
             WindowActions.Click(main.RibbonBar1, main.itemCustomer)
         End Using
@@ -104,15 +103,5 @@ Public Class CustomerTests
         Dim format As MethodInfo = GetType(frmCustomer).GetMethod("FormatContactLine", BindingFlags.NonPublic Or BindingFlags.Instance)
 
         Assert.Equal(expected, format.Invoke(_form, New Object() {isCorp, separator, "12 Main St", city, state, "62701"}))
-    End Sub
-End Class
-
-''' <summary>A dialog that closes as soon as it is shown, standing for a dialog the test passes.</summary>
-Friend Class ClosingWindow
-    Inherits Form
-
-    Protected Overrides Sub OnShown(ByVal e As EventArgs)
-        MyBase.OnShown(e)
-        Close()
     End Sub
 End Class

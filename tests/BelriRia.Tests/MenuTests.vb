@@ -19,7 +19,10 @@ Public Class MenuTests
             ' is the user's click.
             Dim strip As ToolStrip = main.RibbonBar1.Controls.OfType(Of ToolStrip)().First()
             Dim button As ToolStripItem = strip.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = main.itemCustomer.Text)
-            button.PerformClick()
+            ' Its activation shows the customer group list, which the user closes.
+            Using New ModalAnswers()
+                button.PerformClick()
+            End Using
 
             Dim customer As BelriRia.frmCustomer = Application.OpenForms.OfType(Of BelriRia.frmCustomer)().Single()
             Assert.Same(main, customer.MdiParent)

@@ -237,16 +237,10 @@ Public Class ReceivedTests
 
     <Fact>
     Public Sub DoubleClickingTheGodownListOpensTheListWindowForGodowns()
-        Dim godowns As New Form()
-        ReportContext.ActiveDocument.Instance = godowns
-        Try
-            Using entry As New frmReceivedDetail(), answers As New ModalAnswers()
-                WindowActions.Raise(entry.cmbGodown, "OnDoubleClick", EventArgs.Empty)
-                Assert.Equal({NameOf(Form)}, answers.Shown.ToArray())
-            End Using
-        Finally
-            ReportContext.ActiveDocument.Instance = Nothing
-        End Try
+        Using entry As New frmReceivedDetail(), answers As New ModalAnswers()
+            WindowActions.Raise(entry.cmbGodown, "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal({NameOf(frmManageDetail)}, answers.Shown.ToArray())
+        End Using
     End Sub
 
     <Fact>
