@@ -78,6 +78,7 @@ Partial Public Class frmInvoiceData
     End Sub
 
     Private Sub BuildGroupSummaries(ByVal sender As Object, ByVal e As EventArgs) Handles btnReportSaleDate.Click
+        ReportContext.ActiveDocument.Instance = My.Forms.frmCalendar
         Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         Dim countSummary, totalSummary As GridGroupSummaryItem
         If If(DatabaseModule.IsInitialized, 1, 0) = ConstantTable.ReadInt32(56684) Then

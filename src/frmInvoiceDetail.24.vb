@@ -185,6 +185,8 @@ Partial Public Class frmInvoiceDetail
     End Sub
     Private Sub CaptureDialogResult(sender As Object, e As System.EventArgs) Handles _paperFormButton.Click
         ' ShowDialog blocks until the preview dialog closes.
+        ' That dialog is the print margin window, which rebuilds this window's receipt preview.
+        ReportContext.ActiveDocument.Instance = My.Forms.frmSetMargin
         Dim result As DialogResult = ReportContext.ActiveDocument.Instance.ShowDialog()
     End Sub
 End Class

@@ -107,6 +107,14 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub ThePaperFormButtonShowsThePrintMarginWindow()
+        Using answers As New ModalAnswers(pressOK:=False)
+            _invoice._paperFormButton.PerformClick()
+            Assert.Contains(NameOf(frmSetMargin), answers.Shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheDeleteButtonTakesOffTheCurrentLine()
         Dim order As Func(Of String) = AddLinesABC()
         _invoice._dataGridView.CurrentCell = _invoice._dataGridView.Rows(1).Cells("Description")
