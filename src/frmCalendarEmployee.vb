@@ -43,8 +43,8 @@ Public Class frmCalendarEmployee
             ' The placeholder row is added after binding and placed at index 0, so SelectedIndex 0
             ' shows it rather than the first employee.
             Dim drChargeNature As DataRow = dtblChargeNature.NewRow
-            drChargeNature.Item(GLBEmFirstname & " " & GLBEmLastname) = -1
-            drChargeNature.Item(GLBEmCode) = GLBPXToSelect
+            drChargeNature.Item(GLBEmFirstname & " " & GLBEmLastname) = GLBPXToSelect
+            drChargeNature.Item(GLBEmCode) = -1
             dtblChargeNature.Rows.InsertAt(drChargeNature, 0)
             EmployeeCombo.SelectedIndex = 0
         Catch ex As Exception

@@ -79,6 +79,7 @@ Partial Public Class frmEmployee
     Private Sub OnSaveClick(sender As Object, e As EventArgs) Handles btnFilter.Click
         ' This call runs before the initialization check, so it runs even when the grid is not
         ' loaded.
+        ReportContext.ActiveDocument.Instance = My.Forms.frmCalendarEmployee
         Dim mResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
         If If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(42984) Then
         Else

@@ -59,4 +59,4 @@ CREATE TABLE CURRENCIES (ID INTEGER PRIMARY KEY, CurrencyShortName VARCHAR(10));
 CREATE TABLE TAXDOCUMENTS (ID INTEGER PRIMARY KEY, DocumentDescription VARCHAR(255));
 
 -- frmEmployee's delete (its own queries name the employee table only in hidden strings).
-CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY);
+CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY, EmployeeFirstName VARCHAR(255), EmployeeLastName VARCHAR(255));
