@@ -139,13 +139,12 @@ Public Class PeopleTests
     Public Sub FilterAsksForThePeriodAndKeepsTheListWhenNoneIsChosen()
         Dim employees As frmEmployee = OpenedEmployeeWindow()
         Dim list As Object = employees.gridEmployee.DataSource
-        ' The period dialog is the dialogs' part; here a plain window, closed unanswered.
-        ReportContext.ActiveDocument.Instance = New Form() With {.Text = "period"}
+        _db.DoSQL("CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY, EmployeeFirstName TEXT, EmployeeLastName TEXT)")
         DatabaseModule.IsInitialized = False
 
         Using answers As New ModalAnswers(False)
             employees.btnFilter.PerformClick()
-            Assert.Equal({"Form"}, answers.Shown)
+            Assert.Equal({NameOf(frmCalendarEmployee)}, answers.Shown)
         End Using
         Assert.Same(list, employees.gridEmployee.DataSource)
     End Sub
