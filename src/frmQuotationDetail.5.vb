@@ -53,7 +53,9 @@ Partial Class frmQuotationDetail
         Dim purchase_price As New DataGridViewTextBoxColumn()
         ' Columns are named only after this call; the lookups by name at the end of this method
         ' depend on those names being set first.
-        grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {ID, ProductCodeColumn, ProductNameColumn, PriceColumn, DiscountColumn, VATTypeColumn, price_pro, NumProductsColumn, price_wo_vat, RemoveActivityButtonColumn, RemoveActivityCopy, SubTotalColumn, VATColumn, in_house, purchase_price})
+        ' CalculateTotals reads quantity and price at 2 and 3, the VAT percent at 5 and the VAT amount
+        ' at 6, and writes the line total at 7; the stock check reads the code at 0.
+        grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {ProductCodeColumn, ProductNameColumn, NumProductsColumn, PriceColumn, DiscountColumn, price_pro, VATColumn, SubTotalColumn, ID, VATTypeColumn, price_wo_vat, RemoveActivityButtonColumn, RemoveActivityCopy, in_house, purchase_price})
 
         ID.Name = "ID"
         ID.HeaderText = "ID"

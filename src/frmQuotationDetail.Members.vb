@@ -40,14 +40,14 @@ Partial Public Class frmQuotationDetail
     End Enum
 
     ''' <summary>
-    ''' Cell positions in the quotation's item grid: the two description cells, the code and the
-    ''' unit key.
+    ''' Cell positions in the quotation's item grid (InitializeDetailGrid): the description cells
+    ''' (the grid has one, sDes), the code and the unit key (sUnit).
     ''' </summary>
     Private Enum UG010002Quotation
         colDESI01001_GridDet = 1
-        colDESI02001_GridDet = 2
+        colDESI02001_GridDet = 1
         colDESI03001_GridDet = 0
-        colIDUN100_GridDet = 3
+        colIDUN100_GridDet = 16
     End Enum
 
     ''' <summary>

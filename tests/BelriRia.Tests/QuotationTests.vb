@@ -121,6 +121,24 @@ Public Class QuotationTests
     End Sub
 
     <Fact>
+    Public Sub AnEditedQuantityTotalsTheLinesWhereTheGridLaysThemOut()
+        Dim quotation As frmQuotationDetail = OpenNewQuotation()
+        Dim grid As DataGridView = quotation.dgvData
+        Dim line As DataGridViewRow = grid.Rows(grid.Rows.Add())
+        ' The grid's set-up stops at its hidden VAT type query, before it names the quantity
+        ' column: that is its one whole-number column.
+        Dim quantity As Integer = grid.Columns.OfType(Of DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn)().Single().Index
+        line.Cells(grid.Columns("curPrice").Index).Value = 50
+        line.Cells(quantity).Value = 2
+        quotation.chkAutoCalculate.Checked = True
+
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(quantity, 0)})
+
+        Assert.Equal("100.00", quotation.txtGrossAmount.Text)
+        Assert.Equal("0.00", quotation.txtTaxTotal.Text)
+    End Sub
+
+    <Fact>
     Public Sub QuotationWindowKeysPreviewAndClose()
         Dim quotation As frmQuotationDetail = OpenNewQuotation()
         _session.Messages.Shown.Clear()
