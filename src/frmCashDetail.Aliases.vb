@@ -76,6 +76,13 @@ Partial Public Class frmCashDetail
         End Get
     End Property
 
+    ''' <summary>The grid edit's name for the box that makes line discounts amounts, not rates.</summary>
+    Friend ReadOnly Property chkDiscAmount As System.Windows.Forms.CheckBox
+        Get
+            Return chkAmountDiscount
+        End Get
+    End Property
+
     Private Sub PopulateCashDetail()
         FillCashDetail()
     End Sub

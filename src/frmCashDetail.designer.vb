@@ -40,7 +40,6 @@ Partial Class frmCashDetail
     Friend WithEvents chkCashClosed As System.Windows.Forms.CheckBox
     Friend WithEvents chkCashPrinted As System.Windows.Forms.CheckBox
     Friend WithEvents chkDetail As System.Windows.Forms.CheckBox
-    Friend WithEvents chkDiscAmount As System.Windows.Forms.CheckBox
     Friend WithEvents chkMode As System.Windows.Forms.CheckBox
     Friend WithEvents chkOption As System.Windows.Forms.CheckBox
     Friend WithEvents chkStatus As System.Windows.Forms.CheckBox
@@ -207,7 +206,6 @@ Partial Class frmCashDetail
         Me.chkCashClosed = New System.Windows.Forms.CheckBox()
         Me.chkCashPrinted = New System.Windows.Forms.CheckBox()
         Me.chkDetail = New System.Windows.Forms.CheckBox()
-        Me.chkDiscAmount = New System.Windows.Forms.CheckBox()
         Me.chkMode = New System.Windows.Forms.CheckBox()
         Me.chkOption = New System.Windows.Forms.CheckBox()
         Me.chkStatus = New System.Windows.Forms.CheckBox()
@@ -332,7 +330,6 @@ Partial Class frmCashDetail
         Me.LayoutPanel.Controls.Add(Me.chkCashClosed)
         Me.LayoutPanel.Controls.Add(Me.chkCashPrinted)
         Me.LayoutPanel.Controls.Add(Me.chkDetail)
-        Me.LayoutPanel.Controls.Add(Me.chkDiscAmount)
         Me.LayoutPanel.Controls.Add(Me.chkMode)
         Me.LayoutPanel.Controls.Add(Me.chkOption)
         Me.LayoutPanel.Controls.Add(Me.chkStatus)
@@ -855,13 +852,6 @@ Partial Class frmCashDetail
         Me.chkDetail.Text = "chkDetail"
         Me.chkDetail.Name = "chkDetail"
         Me.chkDetail.TabIndex = 82
-        '
-        'chkDiscAmount
-        '
-        Me.chkDiscAmount.AutoSize = True
-        Me.chkDiscAmount.Text = "chkDiscAmount"
-        Me.chkDiscAmount.Name = "chkDiscAmount"
-        Me.chkDiscAmount.TabIndex = 83
         '
         'chkMode
         '
