@@ -7,7 +7,8 @@ Partial Public Class frmCashToInvoice
 
     ''' <summary>
     ''' The client that stands for cash sales; the article list shows the articles linked to it.
-    ''' Zero until the program sets it.
+    ''' No opener hands one on and nothing in the program sets it, so the article list
+    ''' (LoadCashToInvoiceGrid) has no caller: the window lists the cash bills instead.
     ''' </summary>
     Friend CashConractID As Long
 
