@@ -54,17 +54,32 @@ Module modMain
     End Sub
 
     ''' <summary>
-    ''' Applies the signed-in user's rights to the window whose module tag is given. The rights
-    ''' table is not part of this source, so no control is taken away.
+    ''' Applies the signed-in user's rights to the window whose module tag is given (the product
+    ''' window passes lblProductCode.Tag, which no file sets). No rights are kept anywhere in this
+    ''' source, so no control is taken away: the user table's plain reads (frmUser: tblUser's
+    ''' LoginName and UserName, the list's "userid" column) and its hidden save hold a name,
+    ''' password, full name, active flag and admin flag, but no right per window or module; the
+    ''' user window's "Privilege Settings" item (btnPrivilegeSettings) has no handler; the sign-in
+    ''' window (frmLogin, a stand-in) checks no user and sets no RecordStore.Flags.UserId. The body
+    ''' would read the signed-in user's rights for this module tag from the table that such a
+    ''' privilege window keeps.
     ''' </summary>
     Friend Sub UserRights(ByVal moduleTag As Object)
     End Sub
 
     ''' <summary>
-    ''' Fills the combo box with the categories of the given type. The category tables are not
-    ''' part of this source, so the list stays as it is.
+    ''' Fills the combo box with the list of the given kind, through the combo box helper.
+    ''' Product: the product categories, the list that the product window saves its category to
+    ''' (frmProduct.10.vb) and fills its edit box from (frmProduct.8.vb), and that the master list
+    ''' window shows with the same key and name columns; its table and column names are hidden
+    ''' strings, so it fills as far as they let it. vansalers: no file names a van salesmen's list
+    ''' (no query, no master list and no read of the product window's cmbvansales), so that box
+    ''' stays as it is; its table would be the one the van sales code keeps its salesmen in.
     ''' </summary>
     Friend Sub FillCombo(ByVal combo As ComboBox, ByVal type As CategoryType)
+        If type = CategoryType.Product Then
+            Call New clsComboBoxData().PopulateComboBox(combo, Support.StringTable2.GetString(123050), Support.StringTable2.GetString(18453), Support.StringTable2.GetString(123037))
+        End If
     End Sub
 
     ''' <summary>

@@ -21,9 +21,15 @@ Module modSecurity
     Friend gMsgTitle As String = My.Application.Info.Title
 
     ''' <summary>
-    ''' True when the signed-in user may run the action on the named window. The rights table is
-    ''' not part of this source, so every action is allowed (as modMain.UserRights takes nothing
-    ''' away).
+    ''' True when the signed-in user may run the action on the named window (its callers pass the
+    ''' window's Name and VIEW_METHOD, or a toolbar item's Name through EditToolBar). No rights
+    ''' are kept anywhere in this source, so every action is allowed: no table or query names a
+    ''' right per window and action (the user table's plain reads, frmUser's tblUser LoginName and
+    ''' UserName, and its hidden save hold only a name, password, full name, active and admin
+    ''' flag; its "Privilege Settings" item has no handler), and the session knows no user: the
+    ''' sign-in window (frmLogin, a stand-in) sets no RecordStore.Flags.UserId and holds no
+    ''' Credential. The answer would come from the signed-in user's row for this window and action
+    ''' in the table that such a privilege window keeps (see modMain.UserRights).
     ''' </summary>
     Friend Function SecurityActionAllowed(ByVal formName As String, ByVal action As String) As Boolean
         Return True
