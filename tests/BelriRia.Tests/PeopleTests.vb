@@ -358,6 +358,17 @@ Friend Module WindowActions
         Return main
     End Function
 
+    ''' <summary>
+    ''' A copy of the database that the build makes from src/Database/schema.sql and ships beside the
+    ''' program: a test seeds its rows into it and creates no table of its own.
+    ''' </summary>
+    Friend Function DatabaseCopy() As String
+        Dim shipped As String = Path.Combine(Path.GetDirectoryName(New Uri(GetType(frmMain).Assembly.CodeBase).LocalPath), "Database", "Billxpress.mdb")
+        Dim copy As String = Path.GetTempFileName()
+        File.Copy(shipped, copy, True)
+        Return copy
+    End Function
+
     ''' <summary>A click on the item as the bar (ribbon bar, tool bar, tile panel) shows it.</summary>
     Friend Sub Click(ByVal bar As Control, ByVal item As BaseItem)
         Dim strip As ToolStrip = bar.Controls.OfType(Of ToolStrip)().Single()
