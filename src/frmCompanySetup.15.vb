@@ -15,18 +15,20 @@ Partial Public Class frmCompanySetup
     Private Const ImageHeiLimit As Integer = 1024
 
     ''' <summary>
-    ''' The texts of the image dialogs and their messages.
+    ''' The texts of the image dialogs and their messages. No file holds them; a name that says its
+    ''' text has that text, and the others (the message title, the dialog title, the size message's
+    ''' end) are empty, as the hidden texts read.
     ''' </summary>
-    Private Const GF3689 As String = "Company Setup"
+    Private Const GF3689 As String = ""
 
     Private NotInheritable Class GF96
         Friend Const ImageFilter As String = "Image files (*.jpg;*.jpeg;*.png;*.bmp;*.gif)|*.jpg;*.jpeg;*.png;*.bmp;*.gif"
-        Friend Const No_image_larger_than As String = "The image is too large: "
-        Friend Const IMageExtLto512 As String = " KB. Choose an image of at most 512 KB."
+        Friend Const No_image_larger_than As String = "No image larger than "
+        Friend Const IMageExtLto512 As String = ""
     End Class
 
     Private NotInheritable Class GF145
-        Friend Const GC624 As String = "Choose an image"
+        Friend Const GC624 As String = ""
     End Class
 
     ''' <summary>
