@@ -3,13 +3,13 @@ Imports System.Windows.Forms
 Imports Support
 
 ''' <summary>
-''' The company setup window's boxes, previews and image buttons, on a database file of each
-''' test's own. Its Load reads the setup through hidden SQL and reports the error in a message.
+''' The company setup window's boxes, previews and image buttons, on a copy of the shipped database.
+''' Its Load reads the setup through hidden SQL and reports the error in a message.
 ''' </summary>
 Public Class CompanySetupTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _window As frmCompanySetup
 
     Public Sub New()
