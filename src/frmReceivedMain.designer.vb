@@ -534,13 +534,16 @@ Partial Class frmReceivedMain
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Filtros"
         '
-        'The search code reads the filter's box, dates, check and grid view under these names
+        'The search code reads the filter's box, dates, check and grid view under these names, and
+        'the receipt column layout reads the list's grid and view
         '
         Me.txtSearch = Me.FilterTB
         Me.DateBeginPicker = Me.FilterStartDateTimePicker
         Me.DateEndPicker = Me.FilterEndDateTimePicker
         Me.SearchProductCheckBox = Me.ApplicationCheckBox
         Me.GridView1 = Me.GridView
+        Me.GCReceiptDetails = Me.FilterGridControl
+        Me.GVReceiptDetails = Me.GridView
         Me.Toolbar.ResumeLayout(False)
         Me.FilterIncludeGroupBox.ResumeLayout(False)
         Me.FilterIncludeGroupBox.PerformLayout()
