@@ -28,13 +28,6 @@ Public Class clsCommon
     End Function
 
     ''' <summary>
-    ''' Text made safe to stand inside a quoted SQL string: each single quote doubled.
-    ''' </summary>
-    Public Shared Function changeString(ByVal value As String) As String
-        Return Replace("" & value, "'", "''")
-    End Function
-
-    ''' <summary>
     ''' A flag or number as it goes into a command's argument list: True is 1, False is 0.
     ''' </summary>
     Public Shared Function ConvertToCField(ByVal value As Object) As String

@@ -52,7 +52,7 @@ Public Class clsDataBase
             Return 0
         End Try
     End Function
-    Public Function DoSQL(ByVal Sql As String) As Boolean
+    Public Function DoSQL(ByVal Sql As String, ByVal ParamArray values() As Object) As Boolean
         Dim result As Boolean = False
         DatabaseModule.Command = New OleDb.OleDbCommand
         ' Opening sits outside the Try, so a failure to open reaches the caller instead of the
@@ -62,6 +62,7 @@ Public Class clsDataBase
             DatabaseModule.Command.Connection = DatabaseModule.Connection
             DatabaseModule.Command.CommandType = CommandType.Text
             DatabaseModule.Command.CommandText = Sql
+            AddValues(DatabaseModule.Command, values)
             ' The affected-row count is not used; True means only that no exception was raised.
             Dim i As Integer = DatabaseModule.Command.ExecuteNonQuery
             DatabaseModule.Command.Dispose()
@@ -288,9 +289,28 @@ Public Class clsDataBase
         Return DatabaseModule.Command.ExecuteScalar
     End Function
     ''' <summary>
-    ''' Runs the named stored procedure with its argument list; True when no exception was raised.
+    ''' Runs the named stored procedure with its values as parameters, in order; True when no
+    ''' exception was raised.
     ''' </summary>
-    Public Function SetData(ByVal strProcedure As String, ByVal strParams As String) As Boolean
-        Return DoSQL("EXEC " & strProcedure & " " & strParams)
+    Public Function SetData(ByVal strProcedure As String, ByVal ParamArray values() As Object) As Boolean
+        Return DoSQL("EXEC " & strProcedure & " " & String.Join(", ", values.Select(Function(value) "?")), values)
     End Function
+    ''' <summary>
+    ''' The rows that the query gives, its values passed as parameters in order.
+    ''' </summary>
+    Public Function GetTable(ByVal Sql As String, ByVal ParamArray values() As Object) As DataTable
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
+        DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
+        AddValues(DatabaseModule.Command, values)
+        Dim table As New DataTable
+        Using reader As OleDb.OleDbDataReader = DatabaseModule.Command.ExecuteReader
+            table.Load(reader)
+        End Using
+        Return table
+    End Function
+    Private Shared Sub AddValues(ByVal command As OleDb.OleDbCommand, ByVal values() As Object)
+        For Each value As Object In values
+            command.Parameters.AddWithValue("?", value)
+        Next
+    End Sub
 End Class

@@ -52,8 +52,8 @@ Partial Public Class frmQuotationDetail
             ' The new serial ID created at the start is appended after "/".
             strServiceCode = strTempStart & strAdd & intValue.ToString() & "/" & strUnique.Trim()
         End If
-        ' String values are wrapped in single quotes, while the two flags go in unquoted.
-        arrParam = {"'" & clsCommon.changeString(strServiceCode) & "'", "'" & clsCommon.changeString(strServiceName) & "'", "'" & clsCommon.changeString(strTempServiceCode) & "'", clsCommon.ConvertToCField(blnServiceRequired), clsCommon.ConvertToCField(b)}
-        _dataBase.SetData("InsertServices", clsQuotationMaster.GetQuotationInsertParams(arrParam))
+        ' The values go to the procedure as parameters, the two flags as 1 or 0.
+        arrParam = {strServiceCode, strServiceName, strTempServiceCode, clsCommon.ConvertToCField(blnServiceRequired), clsCommon.ConvertToCField(b)}
+        _dataBase.SetData("InsertServices", arrParam)
     End Sub
 End Class

@@ -85,9 +85,9 @@ Partial Public Class frmQuotationDetail
                 _comboBoxData.ComboBoxBind(cboBillingName, sqlQuotationBillingName, _
                             mconFieldQuotationMasterBillingName, mconFieldBillingName)
 
-                strSQL = mconSQLGetCustomerBillingName & CStr(_pendingTicks)
-                _comboBoxData.ComboBoxBind(cboBillingName, strSQL, _
-                        mconFieldQuotationMasterBillingName)
+                cboBillingName.ValueMember = Nothing
+                cboBillingName.DisplayMember = mconFieldQuotationMasterBillingName
+                cboBillingName.DataSource = _dataBase.GetTable(mconSQLGetCustomerBillingName, _pendingTicks)
             Else
                 _comboBoxData.ComboBoxBind(cboBillingName, sqlQuotationBillingName, _
                             mconFieldQuotationMasterBillingName, mconFieldBillingName)

@@ -237,14 +237,14 @@ Partial Public Class frmQuotationDetail
     End Enum
 
     Private ReadOnly ApplicationTitle As String = My.Application.Info.Title
-    Private Const mmsgRsPleaseSaved As String = "Add at least one item to the quotation first."
+    Private Const mmsgRsPleaseSaved As String = ""
 
     ' Billing-name lookups of the customer combo.
     Private Const mconQueryNone As String = ""
     Private Const mconFieldBillingName As String = "BillingID"
     Private Const mconFieldQuotationMasterBillingName As String = "BillingName"
     Private Const sqlQuotationBillingName As String = "SELECT BillingID, BillingName FROM tblBillingName"
-    Private Const mconSQLGetCustomerBillingName As String = "SELECT BillingName FROM tblBillingName WHERE CustomerID = "
+    Private Const mconSQLGetCustomerBillingName As String = "SELECT BillingName FROM tblBillingName WHERE CustomerID = ?"
 
     ''' <summary>
     ''' Moves the focus to the next control in tab order.
