@@ -74,7 +74,7 @@ Partial Public Class frmQuotationDetail
     End Sub
 
 
-    Private Sub FilterKeyPressFirst(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterKeyPressFirst(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLength.KeyPress
 
         ' Enter's character code 13 equals Keys.Enter, so this test catches Enter.
         If Asc(e.KeyChar) = Keys.Enter Then
@@ -88,7 +88,7 @@ Partial Public Class frmQuotationDetail
 
     End Sub
 
-    Private Sub FilterKeyPressSecond(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterKeyPressSecond(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWidth.KeyPress
 
 
         If Asc(e.KeyChar) = Keys.Enter Then

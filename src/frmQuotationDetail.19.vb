@@ -89,7 +89,7 @@ Partial Public Class frmQuotationDetail
         End If
     End Sub
 
-    Private Sub ApplyFirstFieldDefault(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyFirstFieldDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtField1.Leave
         ' VB's Or evaluates both tests, so the second check runs even when the first one
         ' already matched. When either test holds, the field is seeded with the format entry
         ' itself, so the next line always converts that seeded text instead of an empty or
@@ -100,13 +100,13 @@ Partial Public Class frmQuotationDetail
         Support.SlotHolder075.Invoke(txtField1, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField1)), Support.StringTable2.GetString(10638)))
     End Sub
 
-    Private Sub ApplySecondFieldDefault(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplySecondFieldDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtField2.Leave
         ' Same rule as the first field, with its own flag offsets.
         If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtField2), "", Support.ResourceReader.ReadInt32(103784) <> 0) = Support.ResourceReader.ReadInt32(103788) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtField2)) = Support.ResourceReader.ReadInt32(103792) Then Support.SlotHolder075.Invoke(txtField2, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtField2, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField2)), Support.StringTable2.GetString(10638)))
     End Sub
 
-    Private Sub ApplyThirdFieldDefault(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyThirdFieldDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtField3.Leave
         ' Same rule as the first field, with its own flag offsets.
         If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtField3), "", Support.ResourceReader.ReadInt32(103796) <> 0) = Support.ResourceReader.ReadInt32(103800) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtField3)) = Support.ResourceReader.ReadInt32(103804) Then Support.SlotHolder075.Invoke(txtField3, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtField3, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField3)), Support.StringTable2.GetString(10638)))

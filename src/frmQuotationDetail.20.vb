@@ -1,7 +1,7 @@
 Partial Public Class frmQuotationDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub FormatWidthField(sender As Object, e As EventArgs)
+    Private Sub FormatWidthField(sender As Object, e As EventArgs) Handles txtWidth.Leave
         ' CDbl on the next line cannot convert empty text, so empty input is replaced before
         ' formatting. Val returns 0 for empty text, so evaluating both operands of Or cannot
         ' throw.
@@ -9,12 +9,12 @@ Partial Public Class frmQuotationDetail
         txtWidth.Text = Format(CDbl(txtWidth.Text), Support.StringTable2.GetString(10638))
     End Sub
 
-    Private Sub FormatHeightField(sender As Object, e As EventArgs)
+    Private Sub FormatHeightField(sender As Object, e As EventArgs) Handles txtHeight.Leave
         If txtHeight.Text = "" Or Val(txtHeight.Text) = Support.ResourceReader.ReadInt32(103828) Then txtHeight.Text = Support.StringTable2.GetString(10638)
         txtHeight.Text = Format(CDbl(txtHeight.Text), Support.StringTable2.GetString(10638))
     End Sub
 
-    Private Sub FormatQuantityField(sender As Object, e As EventArgs)
+    Private Sub FormatQuantityField(sender As Object, e As EventArgs) Handles txtQty.Leave
         ' Quantity is reset to a stored integer but, unlike width and height, is not reformatted.
         If txtQty.Text = "" Or Val(txtQty.Text) = Support.ResourceReader.ReadInt32(103840) Then txtQty.Text = CStr(Support.ResourceReader.ReadInt32(103844))
     End Sub

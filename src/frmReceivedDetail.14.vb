@@ -28,7 +28,7 @@ Partial Public Class frmReceivedDetail
         Dim _response As DialogResult = ReportContext.ActiveDocument.ConfirmDialog.ShowDialog()
     End Sub
 
-    Private Sub ShowReceivedSummary(sender As Object, e As EventArgs)
+    Private Sub ShowReceivedSummary(sender As Object, e As EventArgs) Handles dtpDateInvoice.ValueChanged
         lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(CurrencyTextBoxX11.Value, CurrencyTextBoxX11.Value)
     End Sub
 

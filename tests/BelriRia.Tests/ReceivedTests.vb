@@ -11,7 +11,7 @@ Imports Support
 Public Class ReceivedTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _db As New clsDataBase()
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
     Private ReadOnly _quiet As Boolean = AppFlags.IsQuietMode
@@ -53,6 +53,19 @@ Public Class ReceivedTests
     End Sub
 
     <Fact>
+    Public Sub ChangingTheEntrysInvoiceDateWritesItsDayCount()
+        AppFlags.IsQuietMode = False
+        Dim list As frmReceivedMain = ReceivedList()
+        WindowActions.Click(list.Toolbar, list.InsertItem)
+        Dim entry As frmReceivedDetail = EntryWindows().Single()
+
+        entry.dtpDateInvoice.Value = entry.dtpDateInvoice.Value.AddDays(3)
+
+        ' The count runs from the invoice date to itself; the words around it are hidden texts.
+        Assert.Contains("0", entry.lblStaticTaxableP.Text)
+    End Sub
+
+    <Fact>
     Public Sub F4OpensTheEntryWindowButShiftF4DoesNot()
         AppFlags.IsQuietMode = False
         Dim list As frmReceivedMain = ReceivedList()
@@ -81,8 +94,7 @@ Public Class ReceivedTests
     <InlineData(1, False)>
     Public Sub AnUnregisteredCopyAddsNoEntryWhileAReceivedEntryIsLocked(locked As Integer, opens As Boolean)
         AppFlags.IsQuietMode = True
-        _db.DoSQL("CREATE TABLE Received (ReceivedID INTEGER, Locked INTEGER)")
-        _db.DoSQL("INSERT INTO Received VALUES (1, " & locked & ")")
+        _db.DoSQL("INSERT INTO Received (ReceivedID, Locked) VALUES (1, " & locked & ")")
         Dim list As frmReceivedMain = ReceivedList()
 
         WindowActions.Click(list.Toolbar, list.InsertItem)
