@@ -3,7 +3,7 @@ Imports Support
 
 ''' <summary>
 ''' frmMain's ribbon: a click on a button reaches its menu handler, which opens the window inside the
-''' main window.
+''' main window, on a copy of the shipped database.
 ''' </summary>
 Public Class MenuTests
     <Fact>
@@ -12,9 +12,9 @@ Public Class MenuTests
         ' handler reports it and the window stays open.
         Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
         AddHandler Application.ThreadException, onError
-        Dim main As New BelriRia.frmMain()
+        Dim database As String = WindowActions.DatabaseCopy()
         Try
-            main.Show()
+            Dim main As frmMain = WindowActions.ShownMain(database)
             ' The ribbon bar shows its buttons on a tool strip; a click on the customer button's view
             ' is the user's click.
             Dim strip As ToolStrip = main.RibbonBar1.Controls.OfType(Of ToolStrip)().First()
@@ -29,10 +29,10 @@ Public Class MenuTests
             Assert.Contains(customer, main.MdiChildren)
             Assert.Equal(DockStyle.Fill, customer.Dock)
         Finally
-            AppFlags.CloseCheck = True
-            main.Close()
-            AppFlags.CloseCheck = False
+            WindowActions.CloseAll()
             RemoveHandler Application.ThreadException, onError
+            DatabaseModule.Connection.Close()
+            IO.File.Delete(database)
         End Try
     End Sub
 End Class

@@ -3,19 +3,28 @@ Imports Support
 
 ''' <summary>
 ''' The main window's ribbon items that open their windows or close the main window, and the start
-''' page the Metro UI item opens, each clicked as the user clicks it, on a database file of the
-''' test's own. The windows' Loads read hidden texts and fail; a message loop's handler reports
+''' page the Metro UI item opens, each clicked as the user clicks it, on a copy of the shipped
+''' database. The windows' Loads read hidden texts and fail; a message loop's handler reports
 ''' that and the windows stay open.
 ''' </summary>
 Public Class RibbonTests
     Implements IDisposable
 
-    Private ReadOnly _session As New MainWindowSession()
-    Private ReadOnly _main As frmMain = _session.Main
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
+    Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+    Private ReadOnly _main As frmMain
+
+    Public Sub New()
+        AddHandler Application.ThreadException, _onError
+        _main = WindowActions.ShownMain(_path)
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        _session.Dispose()
+        WindowActions.CloseAll()
         RegisterFormHolder.RegisterForm = Nothing
+        RemoveHandler Application.ThreadException, _onError
+        DatabaseModule.Connection.Close()
+        IO.File.Delete(_path)
     End Sub
 
     <Fact>

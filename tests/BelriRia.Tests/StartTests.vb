@@ -33,9 +33,7 @@ Public Class StartTests
     ''' </summary>
     <Fact>
     Public Sub TheStartOpensTheDatabaseDbsourceIniNamesAndTheQuotationCountReadsIt()
-        Dim shipped As String = Path.Combine(Path.GetDirectoryName(New Uri(GetType(frmMain).Assembly.CodeBase).LocalPath), "Database", "Billxpress.mdb")
-        Dim database As String = Path.GetTempFileName()
-        File.Copy(shipped, database, True)
+        Dim database As String = WindowActions.DatabaseCopy()
         Dim ini As String = Path.Combine(Application.StartupPath, "Dbsource.ini")
         File.WriteAllLines(ini, {"[Database]", "Source=" & database})
         Dim label As String = DatabaseModule.LabelText

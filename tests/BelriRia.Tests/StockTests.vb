@@ -9,7 +9,7 @@ Imports Support
 Public Class StockTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
     Private ReadOnly _quiet As Boolean = AppFlags.IsQuietMode
 
