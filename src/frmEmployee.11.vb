@@ -29,7 +29,7 @@ Partial Public Class frmEmployee
     Private Sub DeleteEmployee(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click
         Dim row As DataRow = viewEmployee.GetFocusedDataRow()
         If row Is Nothing Then Exit Sub
-        If MessageBox.Show("Delete this employee?", gMsgTitle, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+        If MessageBox.Show("", gMsgTitle, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         Using command As New OleDbCommand("DELETE FROM " & EmployeeTable & " WHERE " & EmployeeKey & " = ?", DatabaseModule.Connection)
             command.Parameters.AddWithValue("?", row(EmployeeKey))

@@ -621,6 +621,15 @@ Partial Class frmEmployee
         Me.Controls.Add(Me.pnlCommands)
         Me.Controls.Add(Me.SearchPanel)
         Me.Controls.Add(Me.pnlHeader)
+        '
+        'The shortcut keys read the tool bar items whose actions they run under these names
+        '
+        Me.NewButton = Me.btnAdd
+        Me.EditButton = Me.btnEdit
+        Me.DeleteButton = Me.btnDelete
+        Me.PrintButton = Me.btnPrint
+        Me.ExportButton = Me.btnExport
+        Me.CloseButton = Me.btnClose
         Me.gpDatagrid.ResumeLayout(False)
         Me.gpDatagrid.PerformLayout()
         CType(Me.gridEmployee, System.ComponentModel.ISupportInitialize).EndInit()

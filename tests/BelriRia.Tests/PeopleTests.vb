@@ -6,14 +6,14 @@ Imports Support
 
 ''' <summary>
 ''' The user, supplier and employee windows, the start window's tiles and the main window's
-''' logout, as the menus open them, on a database file of each test's own. The windows' Loads read
+''' logout, as the menus open them, on a copy of the shipped database for each test. The windows' Loads read
 ''' hidden texts and fail; a message loop's handler reports that and the windows stay open, as
 ''' they do for the user.
 ''' </summary>
 Public Class PeopleTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _db As New clsDataBase()
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
     Private ReadOnly _userId As Integer = RecordStore.Flags.UserId
@@ -81,10 +81,10 @@ Public Class PeopleTests
     <InlineData("newone", Nothing, "Owen Neil", "This user name already exists.")>
     <InlineData("o'neil", "O'NEIL", "Owen Neil", "This user name already exists.")>
     Public Sub SaveUserRefusesALoginOrNameAnotherUserHasUnlessItIsTheUsersOwnLogin(login As String, loginTag As String, name As String, message As String)
-        _db.DoSQL("CREATE TABLE tblUser (UserID INTEGER, LoginName TEXT, UserName TEXT)")
-        _db.DoSQL("INSERT INTO tblUser VALUES (5, 'o''neil', 'Owen Neil')")
+        _db.DoSQL("INSERT INTO tblUser (LoginName, UserName) VALUES ('o''neil', 'Owen Neil')")
 
         Assert.Equal({message}, SaveUser(login, "pw", name, loginTag))
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM tblUser"))
     End Sub
 
     <Fact>
@@ -102,6 +102,21 @@ Public Class PeopleTests
             WindowActions.Click(window.ToolStrip, window.btnEdit)
             Assert.Equal({"You cannot edit your own detail!"}, answers.Shown)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheUserWindowShowsTheAdminFlagOnAnAdminBoxOfItsOwnBesideEnable()
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar5, main.itemUserData)
+        Dim users As frmUser = Application.OpenForms.OfType(Of frmUser)().Single()
+        ' A user's load and save run hidden SQL and stop there; the admin flag's box is the one
+        ' they would fill and read, and the Enable box keeps the active flag that the save writes.
+        Assert.True(users.chkXAdmin.Visible)
+        Assert.Same(users.chkEnable.Parent, users.chkXAdmin.Parent)
+
+        users.chkXAdmin.Checked = True
+
+        Assert.False(users.chkActive.Checked)
     End Sub
 
     <Fact>
@@ -139,7 +154,6 @@ Public Class PeopleTests
     Public Sub FilterAsksForThePeriodAndKeepsTheListWhenNoneIsChosen()
         Dim employees As frmEmployee = OpenedEmployeeWindow()
         Dim list As Object = employees.gridEmployee.DataSource
-        _db.DoSQL("CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY, EmployeeFirstName TEXT, EmployeeLastName TEXT)")
         DatabaseModule.IsInitialized = False
 
         Using answers As New ModalAnswers(False)
@@ -151,11 +165,14 @@ Public Class PeopleTests
 
     <Fact>
     Public Sub DeleteRemovesTheFocusedEmployeeOnceConfirmed()
-        _db.DoSQL("CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY, Name TEXT)")
-        _db.DoSQL("INSERT INTO Employees VALUES (4, 'Ann')")
-        _db.DoSQL("INSERT INTO Employees VALUES (9, 'Bee')")
+        _db.DoSQL("INSERT INTO Employees (EmployeeID, EmployeeFirstName) VALUES (4, 'Ann')")
+        _db.DoSQL("INSERT INTO Employees (EmployeeID, EmployeeFirstName) VALUES (9, 'Bee')")
         Dim employees As frmEmployee = OpenedEmployeeWindow()
-        _db.DataSetBound("SELECT * FROM Employees ORDER BY EmployeeID", "Employees", employees.gridEmployee)
+        ' The list's own query is a hidden string; the list shows the two employees as it would.
+        Dim list As New DataTable()
+        list.Columns.Add("EmployeeID", GetType(Integer))
+        list.Rows.Add(4) : list.Rows.Add(9)
+        employees.gridEmployee.DataSource = list
         employees.viewEmployee.FocusedRowHandle = 1
 
         ' The list's reload after the delete runs the list's hidden SQL and stops there.
@@ -165,6 +182,25 @@ Public Class PeopleTests
 
         Assert.Equal(1L, _db.RecordCount("SELECT * FROM Employees WHERE EmployeeID = 4"))
         Assert.Equal(0L, _db.RecordCount("SELECT * FROM Employees WHERE EmployeeID = 9"))
+    End Sub
+
+    <Fact>
+    Public Sub TheNewKeyRunsNewWhileTheNewButtonIsOn()
+        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        ' Every key code reads 0 from the hidden table, so the first branch, New, takes key 0.
+        employees.txtEmployeeLastName.Text = "Lee"
+        employees.btnAdd.Enabled = False
+        WindowActions.KeyDown(employees, Keys.None)
+        Assert.Equal("Lee", employees.txtEmployeeLastName.Text)
+
+        employees.btnAdd.Enabled = True
+        ' New empties the entry, then refills its two lists through hidden queries, whose
+        ' failures are answered.
+        Using New ModalAnswers()
+            WindowActions.KeyDown(employees, Keys.None)
+        End Using
+
+        Assert.Equal("", employees.txtEmployeeLastName.Text)
     End Sub
 
     <Fact>
@@ -219,14 +255,12 @@ Public Class PeopleTests
     End Sub
 
     Private Function OpenedSupplierWindow() As frmSupplier
-        _db.DoSQL("CREATE TABLE tblSupplier (SupplierID TEXT, SupplierName TEXT, Address TEXT, Address2 TEXT, Address3 TEXT, Phone TEXT, Fax TEXT, Contact TEXT, Mobile TEXT, Email TEXT)")
-        _db.DoSQL("INSERT INTO tblSupplier VALUES ('S01', 'Anan', '1 Road', 'Soi 2', 'Bangkok', '021', '022', 'Ann', '081', 'a@x.th')")
-        _db.DoSQL("INSERT INTO tblSupplier VALUES ('S02', 'Boon', '', '', '', '', '', '', '', '')")
+        Const Columns As String = "INSERT INTO tblSupplier (SupplierID, SupplierName, Address, Address2, Address3, Phone, Fax, Contact, Mobile, Email) "
+        _db.DoSQL(Columns & "VALUES ('S01', 'Anan', '1 Road', 'Soi 2', 'Bangkok', '021', '022', 'Ann', '081', 'a@x.th')")
+        _db.DoSQL(Columns & "VALUES ('S02', 'Boon', '', '', '', '', '', '', '', '')")
         Dim main As frmMain = WindowActions.ShownMain(_path)
         WindowActions.Click(main.RibbonBar1, main.itemSupplier)
-        Dim window As frmSupplier = Application.OpenForms.OfType(Of frmSupplier)().Single()
-        window.dgvData.DataSource = DBManager.GetDataTable("SELECT * FROM tblSupplier")
-        Return window
+        Return Application.OpenForms.OfType(Of frmSupplier)().Single()
     End Function
 
     <Fact>
@@ -260,7 +294,6 @@ Public Class PeopleTests
     <Fact>
     Public Sub DisplayAsksForTheTextToFindInTheFocusedColumnAndAnEmptyAnswerListsEverySupplier()
         Dim window As frmSupplier = OpenedSupplierWindow()
-        window.dgvData.DataSource = DBManager.GetDataTable("SELECT * FROM tblSupplier WHERE SupplierID = 'S01'")
         ' The user clicks a name cell; the load's column setup hides the columns here.
         window.GridView1.Columns(1).Visible = True
         Dim cells As DataGridView = window.dgvData.Controls.OfType(Of DataGridView)().Single()
