@@ -35,7 +35,7 @@ Partial Public Class frmUser
 
     Friend ReadOnly Property chkXAdmin As System.Windows.Forms.CheckBox
         Get
-            Return chkEnable
+            Return chkAdmin
         End Get
     End Property
 

@@ -44,6 +44,7 @@ Partial Class frmUser
         Me.txtCompleteName = New System.Windows.Forms.TextBox()
         Me.chkXNew = New System.Windows.Forms.CheckBox()
         Me.chkCashInOnly = New System.Windows.Forms.CheckBox()
+        Me.chkAdmin = New System.Windows.Forms.CheckBox()
         Me.rbView = New System.Windows.Forms.RadioButton()
         Me.txtSearch = New System.Windows.Forms.TextBox()
         Me.btnRefresh = New System.Windows.Forms.Button()
@@ -73,6 +74,7 @@ Partial Class frmUser
         Me.gpNewUser.Controls.Add(Me.txtCompleteName)
         Me.gpNewUser.Controls.Add(Me.chkXNew)
         Me.gpNewUser.Controls.Add(Me.chkCashInOnly)
+        Me.gpNewUser.Controls.Add(Me.chkAdmin)
         Me.gpNewUser.Controls.Add(Me.rbView)
         Me.gpNewUser.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.gpNewUser.Font = New System.Drawing.Font("Segoe UI Semilight", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -301,6 +303,13 @@ Partial Class frmUser
         Me.chkCashInOnly.AutoSize = True
         Me.chkCashInOnly.Location = New System.Drawing.Point(320, 207)
         Me.chkCashInOnly.Name = "chkCashInOnly"
+        '
+        'chkAdmin
+        '
+        Me.chkAdmin.AutoSize = True
+        Me.chkAdmin.Location = New System.Drawing.Point(215, 207)
+        Me.chkAdmin.Name = "chkAdmin"
+        Me.chkAdmin.Text = "Admin"
         '
         'rbView
         '

@@ -8,8 +8,9 @@ CREATE TABLE CustomerPrice (CustomerPriceID INTEGER PRIMARY KEY, customerid INTE
 CREATE TABLE Unit (unitId INTEGER PRIMARY KEY, unitname VARCHAR(50));
 CREATE TABLE Product (ProductID INTEGER PRIMARY KEY, ProductName VARCHAR(255), ManualAddingProductNamer VARCHAR(255), ManualQtyProductNama VARCHAR(255), IsDiscontinued BIT, IsDeleted BIT);
 
--- frmUser's login and user name checks.
-CREATE TABLE tblUser (LoginName VARCHAR(50), UserName VARCHAR(255));
+-- frmUser's login and user name checks; the name check (clsDataBase.DuplicateName) takes the
+-- first column of the user's row as its answer, so the row's key comes first.
+CREATE TABLE tblUser (userid INTEGER PRIMARY KEY, LoginName VARCHAR(50), UserName VARCHAR(255));
 
 -- frmProduct's count and code/name lookups.
 CREATE TABLE tblProduct (P_ID INTEGER PRIMARY KEY, P_Code VARCHAR(50), P_Name VARCHAR(255));
