@@ -31,8 +31,9 @@ Partial Public Class frmCustomer
 
     ''' <summary>
     ''' Writes the checked entry to the Customer table: a new row while the window is on a new
-    ''' customer, else the row of the customer loaded from the list. The columns are those the
-    ''' window's own plain SQL and list read: customerid, Name and the account code CUFM_CODE.
+    ''' customer, else the row of the customer loaded from the list or saved last. The columns are
+    ''' those the window's own plain SQL and list read: customerid, Name and the account code
+    ''' CUFM_CODE.
     ''' </summary>
     Private Sub SaveCustomer()
         Dim sql As String
@@ -48,6 +49,13 @@ Partial Public Class frmCustomer
             If Not _autoIdEnabled Then command.Parameters.AddWithValue("?", _customerId)
             command.ExecuteNonQuery()
         End Using
+        ' After an insert the window holds the saved customer, so the next Apply updates its row.
+        If _autoIdEnabled Then
+            Using command As New OleDb.OleDbCommand("SELECT MAX(customerid) FROM Customer", DatabaseModule.Connection)
+                _customerId = CLng(command.ExecuteScalar())
+            End Using
+            _autoIdEnabled = False
+        End If
         txtNameEnglish.Tag = Trim(txtNameEnglish.Text)
     End Sub
 

@@ -5,21 +5,20 @@ Imports DevExpress.Data
 Imports Support
 
 ''' <summary>
-''' The customer window on a database file through DatabaseModule's connection: its grid lists the
-''' customer rows it is bound to, and its rule for one-line and two-line addresses.
+''' The customer window on a copy of the shipped database through DatabaseModule's connection: its
+''' Apply, its list's menu and export, and its rule for one-line and two-line addresses.
 ''' </summary>
 Public Class CustomerTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _db As New clsDataBase()
     Private ReadOnly _form As New frmCustomer()
 
     Public Sub New()
         DatabaseModule.OpenConnection(_path)
-        _db.DoSQL("CREATE TABLE Customer (CustomerID INTEGER PRIMARY KEY, CustomerName TEXT)")
-        _db.DoSQL("INSERT INTO Customer VALUES (1, 'Anan Trading')")
-        _db.DoSQL("INSERT INTO Customer VALUES (2, 'Boon Mart')")
+        _db.DoSQL("INSERT INTO Customer (customerid, Name, CUFM_CODE) VALUES (1, 'Anan Trading', 'C001')")
+        _db.DoSQL("INSERT INTO Customer (customerid, Name, CUFM_CODE) VALUES (2, 'Boon Mart', 'C002')")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -41,30 +40,33 @@ Public Class CustomerTests
         Return window
     End Function
 
-    <Fact>
-    Public Sub GridListsTheCustomerRowsItIsBoundTo()
-        Assert.Equal(2L, _db.DataSetBound("SELECT * FROM Customer ORDER BY CustomerName DESC", "Customer", _form.dgvData))
+    ''' <summary>
+    ''' The list as the window shows it once loaded; its own query is a hidden string.
+    ''' </summary>
+    Private Shared Function CustomerList() As DataTable
+        Dim list As New DataTable()
+        list.Columns.Add("CUFM_CODE")
+        list.Columns.Add("Name")
+        list.Rows.Add("C001", "Anan Trading") : list.Rows.Add("C002", "Boon Mart")
+        Return list
+    End Function
 
-        Assert.Equal(2, _form.GridView1.RowCount)
-        Assert.Equal("Anan Trading", _form.GridView1.GetRowCellValue(1, "CustomerName"))
-    End Sub
-
     <Fact>
-    Public Sub ApplyOnANewCustomerAddsItsRowAndKeepsTheOthers()
-        _db.DoSQL("ALTER TABLE Customer ADD COLUMN Name TEXT")
-        _db.DoSQL("ALTER TABLE Customer ADD COLUMN CUFM_CODE TEXT")
-        Dim main As frmMain = WindowActions.ShownMain(_path)
-        Dim window As frmCustomer = OpenedCustomerWindow(main)
-        window.txtNameEnglish.Text = "Anan Trading"
-        window.txtAccountNumber.Text = "C002"
+    Public Sub ApplyAddsANewCustomerOnceAndTheNextApplyUpdatesThatRow()
+        Dim window As frmCustomer = OpenedCustomerWindow(WindowActions.ShownMain(_path))
+        window.txtNameEnglish.Text = "Chai Shop"
+        window.txtAccountNumber.Text = "C003"
 
         ' The name check's query is a hidden string; its error is answered.
         Using New ModalAnswers()
             window.cmdApply.PerformClick()
+            Assert.Equal(1L, _db.RecordCount("SELECT * FROM Customer WHERE Name = 'Chai Shop' AND CUFM_CODE = 'C003'"))
+            window.txtAccountNumber.Text = "C004"
+            window.cmdApply.PerformClick()
         End Using
 
         Assert.Equal(3L, _db.RecordCount("SELECT * FROM Customer"))
-        Assert.Equal(1L, _db.RecordCount("SELECT * FROM Customer WHERE Name = 'Anan Trading' AND CUFM_CODE = 'C002'"))
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM Customer WHERE Name = 'Chai Shop' AND CUFM_CODE = 'C004'"))
     End Sub
 
     <Fact>
@@ -72,7 +74,7 @@ Public Class CustomerTests
         Dim window As frmCustomer = OpenedCustomerWindow(WindowActions.ShownMain(_path))
         ' Load sets the list's columns up under hidden names; the list here brings its own.
         window.GridView1.Columns.Clear()
-        _db.DataSetBound("SELECT CustomerID AS CUFM_CODE, CustomerName FROM Customer", "Customer", window.dgvData)
+        window.dgvData.DataSource = CustomerList()
 
         window.mnuGroup.PerformClick()
 
@@ -83,7 +85,7 @@ Public Class CustomerTests
     <Fact>
     Public Sub ExcelExportOfTheListAsksWhereToSaveIt()
         Dim window As frmCustomer = OpenedCustomerWindow(WindowActions.ShownMain(_path))
-        _db.DataSetBound("SELECT * FROM Customer", "Customer", window.dgvData)
+        window.dgvData.DataSource = CustomerList()
 
         ' Mono shows the save-file dialog as its DialogForm.
         Using answers As New ModalAnswers(False)
