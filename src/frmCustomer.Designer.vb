@@ -77,8 +77,8 @@ Partial Class frmCustomer
     Friend WithEvents mnuUnGroup As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditPanel As System.Windows.Forms.FlowLayoutPanel
     ''' <summary>
-    ''' The customer group window that frmCustomer_Activated opens. The program's files hold no such
-    ''' window, so nothing is created here.
+    ''' The customer group window that frmCustomer_Activated opens: the master list window, which
+    ''' the handler sets here just before it shows it.
     ''' </summary>
     Friend frmCustomerGroup As System.Windows.Forms.Form
 
