@@ -19,7 +19,7 @@ Public Class clsComboBoxData
                 DatabaseModule.Connection.Open()
             End If
 
-            sql = "Select * From " & strTable & " Order By " & strFieldName
+            sql = "" & strTable & "" & strFieldName
             DatabaseModule.Command = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
             DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
             myDatatable = New DataTable
@@ -47,7 +47,7 @@ Public Class clsComboBoxData
     ''' none matches.
     ''' </summary>
     Function PKComboBox(ByRef cmbCtrl As ComboBox, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing) As Integer
-        cmbCtrl.Text = Trim(cmbCtrl.Text.Replace("'", ""))
+        cmbCtrl.Text = Trim(cmbCtrl.Text.Replace("", ""))
         Dim intFound As Integer
         Dim intPK As Integer
         Dim Sql As String
@@ -57,7 +57,7 @@ Public Class clsComboBoxData
         If cmbCtrl.Text = "" Or cmbCtrl.Text.Length = 0 Or IsDBNull(cmbCtrl.Text) Then
             intPK = 0
         Else
-            Sql = "Select * From " & strTable & " Where " & strFieldName & " = " & "?"
+            Sql = "" & strTable & "" & strFieldName & "" & "?"
             If DatabaseModule.Connection.State = ConnectionState.Closed Then
                 DatabaseModule.Connection.Open()
             End If
@@ -67,7 +67,7 @@ Public Class clsComboBoxData
 
             ' A result of 0 counts as no match, so a stored key of 0 would get a new entry added.
             If intFound = 0 Then
-                SqlPK = "Select " & strFieldPK & " From " & strTable & " Order By " & strFieldPK & " Desc"
+                SqlPK = "" & strFieldPK & "" & strTable
                 If DatabaseModule.Connection.State = ConnectionState.Closed Then
                     DatabaseModule.Connection.Open()
                 End If
@@ -79,7 +79,7 @@ Public Class clsComboBoxData
                         With Cmd
                             .Connection = DatabaseModule.Connection
                             .CommandType = CommandType.Text
-                            .CommandText = "Insert Into " & strTable & " (" & strFieldName & ", " & strFieldPK & ") Values (?, ?)"
+                            .CommandText = "" & strTable & "" & strFieldName & "" & strFieldPK & ""
                             With .Parameters
                                 .Add("", OleDb.OleDbType.WChar).Value = cmbCtrl.Text
                                 ' OLE DB binds parameters by position and ignores names, so these

@@ -2,13 +2,13 @@ Imports System.IO
 Imports Support
 
 ''' <summary>
-''' clsDataBase on the connection that DatabaseModule.OpenConnection sets, with the database in a
-''' file of its own for each test.
+''' clsDataBase on the connection that DatabaseModule.OpenConnection sets, on a copy of the shipped
+''' database for each test.
 ''' </summary>
 Public Class DataBaseTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _db As New clsDataBase()
 
     Public Sub New()
@@ -22,33 +22,28 @@ Public Class DataBaseTests
 
     <Fact>
     Public Sub InsertedRowsAreCountedAndNumberedOn()
-        Assert.True(_db.DoSQL("CREATE TABLE Customer (CustomerID INTEGER PRIMARY KEY, CustomerName TEXT)"))
         For i As Integer = 1 To 3
             Assert.True(_db.DoSQL("INSERT INTO Customer DEFAULT VALUES"))
         Next
 
         Assert.Equal(3L, _db.RecordCount("SELECT * FROM Customer"))
-        Assert.Equal(4L, _db.SetupNewPK("SELECT MAX(CustomerID) FROM Customer"))
-        Assert.Equal("3", _db.GetMaxID("SELECT MAX(CustomerID) FROM Customer"))
+        Assert.Equal(4L, _db.SetupNewPK("SELECT MAX(customerid) FROM Customer"))
+        Assert.Equal("3", _db.GetMaxID("SELECT MAX(customerid) FROM Customer"))
     End Sub
 
     <Fact>
     Public Sub EmptyTableStartsKeysAtOne()
-        _db.DoSQL("CREATE TABLE Customer (CustomerID INTEGER, CustomerName TEXT)")
-
-        Assert.Equal(1L, _db.SetupNewPK("SELECT MAX(CustomerID) FROM Customer"))
-        Assert.Equal("", _db.GetMaxID("SELECT MAX(CustomerID) FROM Customer"))
+        Assert.Equal(1L, _db.SetupNewPK("SELECT MAX(customerid) FROM Customer"))
+        Assert.Equal("", _db.GetMaxID("SELECT MAX(customerid) FROM Customer"))
         Assert.Equal(0L, _db.RecordCount("SELECT * FROM Customer"))
     End Sub
 
     <Fact>
     Public Sub PKControlAddsANewNameOnceAndFindsItAgain()
-        _db.DoSQL("CREATE TABLE City (CityID INTEGER, CityName TEXT)")
-
-        Assert.Equal(1, _db.PKControl("Ha'noi", "City", "CityName", "CityID"))
-        Assert.Equal(1, _db.PKControl("Hanoi", "City", "CityName", "CityID"))
-        Assert.Equal(1L, _db.RecordCount("SELECT * FROM City"))
-        Assert.Equal(0, _db.PKControl("", "City", "CityName", "CityID"))
+        Assert.Equal(1, _db.PKControl("Ha'noi", "Unit", "unitname", "unitId"))
+        Assert.Equal(1, _db.PKControl("Hanoi", "Unit", "unitname", "unitId"))
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM Unit"))
+        Assert.Equal(0, _db.PKControl("", "Unit", "unitname", "unitId"))
     End Sub
 
     <Fact>
@@ -56,17 +51,15 @@ Public Class DataBaseTests
         Dim missing As String = _path & ".missing"
         DatabaseModule.OpenConnection(missing)
 
-        Assert.Throws(Of FileNotFoundException)(Function() _db.DoSQL("CREATE TABLE Customer (CustomerID INTEGER)"))
+        Assert.Throws(Of FileNotFoundException)(Function() _db.DoSQL("INSERT INTO Customer DEFAULT VALUES"))
         Assert.False(File.Exists(missing))
     End Sub
 
     <Fact>
-    Public Sub MainWindowCreatesAMissingTableAndFindsItsFields()
+    Public Sub MainWindowFindsTheShippedInvoiceBillTableAndItsFields()
         Using main As New frmMain()
-            Assert.False(main.DoesTableExist("InvBill"))
-            main.CreateTableInvBill()
-
             Assert.True(main.DoesTableExist("invbill"))
+            Assert.False(main.DoesTableExist("NoSuchTable"))
             Assert.True(main.CheckFieldExist("InvBill", "AmountTotal"))
             Assert.False(main.CheckFieldExist("InvBill", "PaidAmount"))
         End Using

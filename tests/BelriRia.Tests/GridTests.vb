@@ -4,12 +4,12 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports Support
 
 ''' <summary>
-''' clsDataBase binding the rows a data reader reads to a grid, with the database in a file of its own.
+''' clsDataBase binding the rows a data reader reads to a grid, on a copy of the shipped database.
 ''' </summary>
 Public Class GridTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
 
     Public Sub New()
         DatabaseModule.OpenConnection(_path)
@@ -23,16 +23,15 @@ Public Class GridTests
     <Fact>
     Public Sub DataReaderBoundShowsTheSelectedRowsInTheGrid()
         Dim db As New clsDataBase()
-        db.DoSQL("CREATE TABLE Customer (CustomerID INTEGER, CustomerName TEXT)")
-        db.DoSQL("INSERT INTO Customer VALUES (1, 'Anna')")
-        db.DoSQL("INSERT INTO Customer VALUES (2, 'Bert')")
-        db.DoSQL("INSERT INTO Customer VALUES (3, 'Cleo')")
+        db.DoSQL("INSERT INTO Customer (customerid, Name) VALUES (1, 'Anna')")
+        db.DoSQL("INSERT INTO Customer (customerid, Name) VALUES (2, 'Bert')")
+        db.DoSQL("INSERT INTO Customer (customerid, Name) VALUES (3, 'Cleo')")
         Dim grid As New GridControl()
 
-        Assert.Equal(2L, db.DataReaderBound("SELECT * FROM Customer WHERE CustomerID > 1 ORDER BY CustomerID", "Customer", grid))
+        Assert.Equal(2L, db.DataReaderBound("SELECT * FROM Customer WHERE customerid > 1 ORDER BY customerid", "Customer", grid))
 
         Dim view = DirectCast(grid.MainView, GridView)
         Assert.Equal(2, view.RowCount)
-        Assert.Equal("Cleo", view.GetRowCellValue(1, "CustomerName"))
+        Assert.Equal("Cleo", view.GetRowCellValue(1, "Name"))
     End Sub
 End Class

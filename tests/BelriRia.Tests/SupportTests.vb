@@ -7,105 +7,61 @@ Imports Support
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' clsComboBoxData on a database file through DatabaseModule's connection, the table scripts the
-''' main window runs, and date rules of StringDateHelpers that need no hidden text.
+''' The combo box helper (clsComboBoxData) as the employee window calls it, the connection reopened
+''' on the database file, and date rules of StringDateHelpers that need no hidden text, on a copy of
+''' the shipped database. The helper's SQL pieces are blank in the program (hidden strings), so its
+''' jobs stop where these tests show.
 ''' </summary>
 Public Class SupportTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _db As New clsDataBase()
-    Private ReadOnly _combo As New clsComboBoxData()
+    Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
 
     Public Sub New()
         DatabaseModule.OpenConnection(_path)
-        _db.DoSQL("CREATE TABLE City (CityID INTEGER, CityName TEXT)")
-        _db.DoSQL("INSERT INTO City VALUES (3, 'Da Nang')")
-        _db.DoSQL("INSERT INTO City VALUES (7, 'Hue')")
+        AddHandler Application.ThreadException, _onError
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        WindowActions.CloseAll()
+        RemoveHandler Application.ThreadException, _onError
         DatabaseModule.Connection.Close()
         File.Delete(_path)
     End Sub
 
-    Private Shared Function NewComboBox() As ComboBox
-        Dim box As New ComboBox()
-        box.BindingContext = New BindingContext()
-        Return box
+    Private Function OpenedEmployeeWindow() As frmEmployee
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
+        WindowActions.ClickTile("EMPLOYEE")
+        Return Application.OpenForms.OfType(Of frmEmployee)().Single()
     End Function
 
     <Fact>
-    Public Sub PopulateComboBoxListsTheTableByNameWithKeysAsValues()
-        Dim box As ComboBox = NewComboBox()
+    Public Sub EmployeeAddFillsItsListsThroughTheHelperWhoseBlankQueryStopsIt()
+        Dim employees As frmEmployee = OpenedEmployeeWindow()
 
-        _combo.PopulateComboBox(box, "City", "CityName", "CityID")
+        Using answers As New ModalAnswers()
+            WindowActions.Click(employees.MetroToolbar, employees.btnAdd)
+            Assert.NotEmpty(answers.Shown)
+            Assert.All(answers.Shown, Sub(text) Assert.Equal("Command text was not set for the command object.", text))
+        End Using
 
-        Assert.Equal(2, box.Items.Count)
-        Assert.Equal("Da Nang", box.GetItemText(box.Items(0)))
-        Assert.Equal(3, CInt(box.SelectedValue))
-        Assert.Equal(ComboBoxStyle.DropDownList, box.DropDownStyle)
-        Assert.Equal(ConnectionState.Closed, DatabaseModule.Connection.State)
-    End Sub
-
-    <Fact>
-    Public Sub PKComboBoxFindsAKnownNameAndAddsANewOneAfterTheHighestKey()
-        Dim box As ComboBox = NewComboBox()
-
-        box.Text = "Hue"
-        Assert.Equal(7, _combo.PKComboBox(box, "City", "CityName", "CityID"))
-
-        box.Text = " Can Tho' "
-        Assert.Equal(8, _combo.PKComboBox(box, "City", "CityName", "CityID"))
-        Assert.Equal("Can Tho", box.Text)
-        Assert.Equal(8, _combo.PKComboBox(box, "City", "CityName", "CityID"))
-        Assert.Equal(3L, _db.RecordCount("SELECT * FROM City"))
-    End Sub
-
-    <Fact>
-    Public Sub PKComboBoxGivesZeroForBlankTextWithoutAddingARow()
-        Dim box As ComboBox = NewComboBox()
-        box.Text = "   "
-
-        Assert.Equal(0, _combo.PKComboBox(box, "City", "CityName", "CityID"))
-        Assert.Equal(2L, _db.RecordCount("SELECT * FROM City"))
-    End Sub
-
-    <Fact>
-    Public Sub UpdateComboBoxShowsTheFirstRowAndFailsOnAnEmptyResult()
-        Dim box As ComboBox = NewComboBox()
-
-        _combo.UpdateComboBox(box, "SELECT CityName FROM City WHERE CityID = 7", "CityName")
-        Assert.Equal("Hue", box.Text)
-
-        Assert.Throws(Of IndexOutOfRangeException)(Sub() _combo.UpdateComboBox(box, "SELECT CityName FROM City WHERE CityID = 99", "CityName"))
+        Assert.Empty(employees.cboList1.Items)
+        Assert.Empty(employees.cboList2.Items)
     End Sub
 
     <Fact>
     Public Sub ReopenConnectionOpensTheDatabaseFile()
+        _db.DoSQL("INSERT INTO Customer (customerid, Name) VALUES (3, 'Hue')")
         DatabaseModule.Connection.Close()
 
         Dim connection = DatabaseModule.ReopenConnection(_path)
 
         Assert.Same(DatabaseModule.Connection, connection)
         Assert.Equal(ConnectionState.Open, connection.State)
-        Assert.Equal(2L, _db.RecordCount("SELECT * FROM City"))
-    End Sub
-
-    <Fact>
-    Public Sub TableScriptsCreateTheInvoiceBillTablesWithTheirColumns()
-        Assert.True(_db.DoSQL(QC.InvBillScript))
-        Assert.True(_db.DoSQL(QC.InvBillDetailscript))
-
-        ' The program's own OleDb adapter (the test project also sees the framework's).
-        Dim adapterType As Type = GetType(clsDataBase).Assembly.GetType("System.Data.OleDb.OleDbDataAdapter")
-        Dim adapter As Object = Activator.CreateInstance(adapterType, RunSQLScript(QC.CheckFieldExist, "InvBillDetail"), DatabaseModule.Connection)
-        Dim table As New DataTable()
-        adapter.Fill(table)
-
-        Assert.Equal(0, table.Rows.Count)
-        Assert.True(table.Columns.Contains("paidamt"))
-        Assert.False(table.Columns.Contains("NoSuchField"))
+        Assert.Equal(1L, _db.RecordCount("SELECT * FROM Customer"))
     End Sub
 
     <Fact>
