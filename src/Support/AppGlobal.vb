@@ -80,9 +80,10 @@ Module AppGlobal
     Friend myDoSql As New DBManager
 
     ''' <summary>
-    ''' The windows' font family, and whether they show the English layout.
+    ''' The windows' font family (no file names it, so it is empty and the default font shows), and
+    ''' whether they show the English layout.
     ''' </summary>
-    Friend Const FONT_NAME_MAIN As String = "Tahoma"
+    Friend Const FONT_NAME_MAIN As String = ""
     Friend isEngLish As Boolean = True
     ''' <summary>
     ''' When set, a post code is typed by hand rather than picked.

@@ -27,12 +27,13 @@ Module modMain
 
     ''' <summary>
     ''' The product table's key field, and the list fields the product window reloads after its
-    ''' master list window closes; strModuleCaption tells that window which list to show.
+    ''' master list window closes; strModuleCaption tells that window which list to show (no file
+    ''' holds its text, so it is empty, as the hidden names read).
     ''' </summary>
     Friend Const strProdID As String = "P_ID"
     Friend Const strProduct As String = "Product"
     Friend Const strBrand As String = "Brand"
-    Friend Const strModuleCaption As String = "Product"
+    Friend Const strModuleCaption As String = ""
 
     ''' <summary>
     ''' True while a window is shown docked inside the main window, which then places it itself.
