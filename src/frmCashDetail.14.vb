@@ -17,11 +17,14 @@ Partial Public Class frmCashDetail
     End Sub
 
     ''' <summary>
-    ''' Opens the slip window for this sale; the slip's PDF takes the sale's number as its name.
+    ''' Opens the slip window for this sale; the slip's PDF takes the sale's number as its name, and
+    ''' the cash receipts read the sale's lines and its number and date from this window.
     ''' </summary>
     Private Sub PrintButton_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
         THU_TIEN_MATHANG_TAXINVOICEXML.ChungTus.Clear()
         THU_TIEN_MATHANG_TAXINVOICEXML.ChungTus.Add(New THU_TIEN_MATHANG_TAXINVOICEXML.ChungTu With {.shdon = CStr(_savedId)})
+        ReportContext.ActiveDocument.ReceiptData = DetailGrid
+        ReportContext.ActiveDocument.frmRecibo = Me
         PrintSlipFormHolder.PrintSlipForm = New frmPrintSlip()
         PrintSlipFormHolder.PrintSlipForm.Show()
     End Sub

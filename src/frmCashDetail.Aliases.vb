@@ -83,6 +83,22 @@ Partial Public Class frmCashDetail
         End Get
     End Property
 
+    ''' <summary>
+    ''' The sale's number and date under the names the A5 cash receipt reads them by; Public, as it
+    ''' reaches them late-bound.
+    ''' </summary>
+    Public ReadOnly Property txtNumero As System.Windows.Forms.TextBox
+        Get
+            Return txtCashNumber
+        End Get
+    End Property
+
+    Public ReadOnly Property dtpFecha As System.Windows.Forms.DateTimePicker
+        Get
+            Return dtpCashDate
+        End Get
+    End Property
+
     Private Sub PopulateCashDetail()
         FillCashDetail()
     End Sub

@@ -28,8 +28,10 @@ Friend NotInheritable Class ReportContext
         End Property
 
         ''' <summary>
-        ''' The receipt rows and the receipt and settings windows that the cash receipts read. None
-        ''' of them is part of this source: each is Nothing until the program sets one.
+        ''' What the cash receipts read: the lines of the sale being printed (ReceiptData) and the
+        ''' window that holds its number and date (frmRecibo), both set by the cash sale window just
+        ''' before it opens the slip window. No window of the program holds a show-logo box for the
+        ''' cash receipts (frmConfiguracion), so that one stays Nothing.
         ''' </summary>
         Friend Property ReceiptData As Object
         Friend Property frmConfiguracion As Object

@@ -4,12 +4,13 @@ Imports Support
 
 ''' <summary>
 ''' The cash sale window as the cash list's add item opens it: its save goes through the tender
-''' window, whose buttons decide whether the sale is saved and whether the slip window opens.
+''' window, whose buttons decide whether the sale is saved and whether the slip window opens, and
+''' the slip window's cash receipts read the sale.
 ''' </summary>
 Public Class CashSaleTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
     Private ReadOnly _timer As New Timer() With {.Interval = 50}
     Private _tenderButton As String
@@ -76,6 +77,24 @@ Public Class CashSaleTests
         Assert.Equal(50.0, AppFlags.ChangeAmount)
         Assert.Same(cash, CashDetailFormHolder.Form)
         Assert.True(PrintSlipFormHolder.PrintSlipForm.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TheSlipWindowsCashReceiptsReadTheLinesNumberAndDateOfTheSale()
+        Dim cash As frmCashDetail = NewSale()
+        _cashGiven = "150"
+        _tenderButton = "btnSaveReceipt"
+        cash.SaveButton.PerformClick()
+        Dim slip As frmPrintSlip = PrintSlipFormHolder.PrintSlipForm
+
+        ' The A4 receipt's page header stops at its first hidden font size, before the lines it
+        ' counts; the names it and the A5 receipt read are the sale's own lines, number and date.
+        Dim stopped As Exception = Record.Exception(Sub() slip.ReceiptButton.PerformClick())
+
+        Assert.Contains("at BelriRia.arCashReceiptTaxA4.OnPageHeaderChanged", stopped.StackTrace)
+        Assert.Same(cash.DetailGrid, ReportContext.ActiveDocument.ReceiptData)
+        Assert.Same(cash.txtCashNumber, ReportContext.ActiveDocument.frmRecibo.txtNumero)
+        Assert.Same(cash.dtpCashDate, ReportContext.ActiveDocument.frmRecibo.dtpFecha)
     End Sub
 
     <Theory>
