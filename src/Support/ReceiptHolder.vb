@@ -1,9 +1,10 @@
 Namespace Global.Support
 Friend NotInheritable Class ReceiptHolder
     ''' <summary>
-    ''' The list's selected index.
+    ''' The list's selected index; a number (a setting that holds the index) is taken as it is.
     ''' </summary>
     Friend Shared Function Invoke(ByVal list As Object) As Integer
+        If TypeOf list Is IConvertible Then Return CInt(list)
         Return list.SelectedIndex
     End Function
 

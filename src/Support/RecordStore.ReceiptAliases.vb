@@ -349,7 +349,84 @@ Namespace Global.Support
                 End Get
             End Property
 
+            Public ReadOnly Property PrinterBin As Integer
+                Get
+                    Return ReceiptBin
+                End Get
+            End Property
+
+            Public ReadOnly Property PaperKind As Integer
+                Get
+                    Return PrintSize
+                End Get
+            End Property
+
+            Public ReadOnly Property ShowValue As Integer
+                Get
+                    Return PrintSize
+                End Get
+            End Property
+
+            Public ReadOnly Property NumberOfCopy As Short
+                Get
+                    Return ReceiptCopies
+                End Get
+            End Property
+
+            ' The normal-2 receipt's item lines, and the A403 receipt's (gnRound), which bounds the
+            ' records the receipt fetches as the other receipts' row limits do.
+            Public ReadOnly Property rsDetailLines As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            Public ReadOnly Property gnRound As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
+            ' The receipt's title under the names the normal and A407 receipts print it by.
+            Public ReadOnly Property HeaderTitle As String
+                Get
+                    Return ReceiptTitle
+                End Get
+            End Property
+
+            Public ReadOnly Property rsHeaderInvoice As String
+                Get
+                    Return ReceiptTitle
+                End Get
+            End Property
+
+            Public ReadOnly Property ReceiptCaption As String
+                Get
+                    Return ReceiptTitle
+                End Get
+            End Property
+
+            ' The settings record under the names of the parts the A401 and A403 receipts read it
+            ' through: the report template row and the invoice settings are this record.
+            Public ReadOnly Property rowReportTemplate As ProductRecord
+                Get
+                    Return Me
+                End Get
+            End Property
+
+            Public ReadOnly Property SettingInvoice As ProductRecord
+                Get
+                    Return Me
+                End Get
+            End Property
+
             ' The company's details under the other names that the A4 receipts read them by.
+            Public ReadOnly Property ADRESS As String
+                Get
+                    Return Address
+                End Get
+            End Property
+
             Public ReadOnly Property AddressLine As String
                 Get
                     Return Address

@@ -250,6 +250,8 @@ Namespace Global.Support
             ''' </summary>
             Public ReceiptRowsPerPage As Integer
             Public ReceiptCopies As Short
+            ''' <summary>The A402 receipt's layout by name (A4, A5 or a quarter sheet).</summary>
+            Public ReportTypeName As String
             Public ReceiptBin As Integer
             Public PhonePrefix, CityPreposition, PhoneEnglish, FaxEnglish, AddressEnglish, CityEnglish, CityPrepositionEnglish, CountryEnglish, CertifiedEmail, Notes2, NotificationLine1, NotificationLine2 As String
         End Structure
