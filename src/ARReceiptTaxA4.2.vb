@@ -19,7 +19,7 @@ Partial Public Class arReceiptTaxA4
 			eArgs.EOF = 0
 		End If
 	End Sub
-	Private Sub UpdatePageIndex(sender As Object, e As System.EventArgs)
+	Private Sub UpdatePageIndex(sender As Object, e As System.EventArgs) Handles Me.ReportStart
 		If _fetchKey < 1 Then
 			_fetchKey = 0
 		Else
