@@ -8,7 +8,7 @@ Imports Support
 Public Class CashListTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _db As New clsDataBase()
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
     Private ReadOnly _quiet As Boolean = AppFlags.IsQuietMode
@@ -45,11 +45,9 @@ Public Class CashListTests
 
     <Fact>
     Public Sub ShowAllListsTheOpenSalesOrdersOfEveryDateWhileAllDatesIsChecked()
-        _db.DoSQL("CREATE TABLE REAL_View_Employees (EmployeeID INTEGER, EmployeeNAME TEXT)")
-        _db.DoSQL("CREATE TABLE REAL_SalesOrders (SALESORDER_OrderID INTEGER, SALESORDER_OrderNumber INTEGER, SALESORDER_CustomerName TEXT, SALESORDER_MadeByUserID INTEGER, SALESORDER_OrderDate TEXT, SALESORDER_DeliveryDate TEXT, SALESORDER_DueDate TEXT, SALESORDER_PaidAmount REAL, SALESORDER_NetAmount REAL, SALESORDER_BaysID INTEGER, SALESORDER_StoreID TEXT)")
         _db.DoSQL("INSERT INTO REAL_View_Employees VALUES (7, 'Ann')")
-        _db.DoSQL("INSERT INTO REAL_SalesOrders VALUES (1, 101, 'Open', 7, '2020-01-02', '2020-01-03', '2020-01-04', 10, 50, 0, 'X')")
-        _db.DoSQL("INSERT INTO REAL_SalesOrders VALUES (2, 102, 'Paid', 7, '2020-01-02', '2020-01-03', '2020-01-04', 50, 50, 0, 'X')")
+        _db.DoSQL("INSERT INTO REAL_SalesOrders (SALESORDER_OrderID, SALESORDER_OrderNumber, SALESORDER_CustomerName, SALESORDER_MadeByUserID, SALESORDER_OrderDate, SALESORDER_DeliveryDate, SALESORDER_DueDate, SALESORDER_PaidAmount, SALESORDER_NetAmount, SALESORDER_BaysID, SALESORDER_StoreID) VALUES (1, 101, 'Open', 7, '2020-01-02', '2020-01-03', '2020-01-04', 10, 50, 0, 'X')")
+        _db.DoSQL("INSERT INTO REAL_SalesOrders (SALESORDER_OrderID, SALESORDER_OrderNumber, SALESORDER_CustomerName, SALESORDER_MadeByUserID, SALESORDER_OrderDate, SALESORDER_DeliveryDate, SALESORDER_DueDate, SALESORDER_PaidAmount, SALESORDER_NetAmount, SALESORDER_BaysID, SALESORDER_StoreID) VALUES (2, 102, 'Paid', 7, '2020-01-02', '2020-01-03', '2020-01-04', 50, 50, 0, 'X')")
         Dim list As frmCashMain = CashList()
         list.CHK_AllDate.Checked = True
 
@@ -61,8 +59,6 @@ Public Class CashListTests
 
     <Fact>
     Public Sub CancelPutsTheBillsPackedItemsBackAndClosesTheList()
-        _db.DoSQL("CREATE TABLE tblItemMaster (ItemID INTEGER, ItemNameTamil TEXT)")
-        _db.DoSQL("CREATE TABLE tblSales (ItemID INTEGER, Particulars TEXT, PackedQuantity REAL, Pack INTEGER, Status TEXT, BillNumberFull INTEGER)")
         _db.DoSQL("INSERT INTO tblSales VALUES (1, 'Box', 4, 3, 'Pack', 9)")
         _db.DoSQL("INSERT INTO tblSales VALUES (2, 'Box', 4, 3, 'Pack', 8)")
         KeyFields.PackKey = 3

@@ -4,13 +4,14 @@ Imports Support
 
 ''' <summary>
 ''' The invoice window's print button in front of the receipt reports: what it refuses to print,
-''' and the layout that the receipt settings pick.
+''' the layout that the receipt settings pick and the settings each layout reads, and the layered
+''' receipts that the print margin window previews.
 ''' </summary>
 <Collection("DatabaseModule")>
 Public Class ReceiptReportTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     ' The windows' Load handlers read hidden strings and raise errors; a message loop's handler
     ' reports them and the window stays open.
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
@@ -59,6 +60,52 @@ Public Class ReceiptReportTests
         Dim ranIn As String = stopped.StackTrace.Split(ChrW(10)).First(Function(frame) frame.Contains(" at BelriRia."))
         Assert.Contains(" at " & layout.FullName & ".", ranIn)
         Assert.Same(invoice, ReportContext.ActiveDocument.Current)
+        invoice.Dispose()
+    End Sub
+
+    <Theory>
+    <InlineData(0, 5, "HeaderTitle")>
+    <InlineData(0, 6, "rsHeaderInvoice")>
+    <InlineData(0, 7, "SelectedIndex")>
+    <InlineData(1, 5, "rowReportTemplate")>
+    <InlineData(1, 6, "ReportTypeName")>
+    <InlineData(1, 7, "SettingInvoice")>
+    <InlineData(1, 10, "PaperKind")>
+    <InlineData(1, 11, "ShowValue")>
+    Public Sub EachLayoutReadsItsPrintSettingsFromTheSettingsRecord(paperSize As Integer, copies As Integer, setting As String)
+        RecordStore.Product.PrintSize = paperSize
+        RecordStore.Product.DefaultPrtCopies = copies
+        RecordStore.Product.ReceiptMultiCopy = ClsEnum.Yes
+        RecordStore.Product.NextInvoiceNo = 2601
+        Dim invoice As frmInvoiceDetail = OpenInvoice()
+        invoice._invoiceIdTextBox.Text = "2605"
+
+        ' Each layout goes on until a hidden value or a later name stops it; the setting it reads
+        ' first (the paper as a number where the normal-3 receipt takes a list's index) is found.
+        Dim stopped As Exception = Record.Exception(Sub() invoice.PrintButton.PerformClick())
+
+        Assert.DoesNotContain("'" & setting & "'", stopped.Message)
+        invoice.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The 5-layer and 6-layer receipts as the print margin window builds them for the invoice window
+    ''' (whose Load stops at its tax-code query before it lists them to choose from): the 5-layer one
+    ''' takes its paper size from the invoice window's box, the 6-layer one its printer bin from the
+    ''' settings and its lines from the invoice grid, and each goes on to its fields, where a hidden
+    ''' array size stops it.
+    ''' </summary>
+    <Fact>
+    Public Sub TheLayeredReceiptsGetPastThePaperSizeAndThePrinterBinToTheirFields()
+        Dim invoice As frmInvoiceDetail = OpenInvoice()
+        invoice._dataGridView.Rows.Add()
+        invoice._dataGridView.Rows.Add()
+
+        Dim fiveLayer As Exception = Record.Exception(Sub() Call New arReceiptForm5Layer().Run())
+        Dim sixLayer As Exception = Record.Exception(Sub() Call New arReceiptForm6Layer().Run())
+
+        Assert.Contains("at BelriRia.arReceiptForm5Layer.BindInvoiceDetailFields", fiveLayer.StackTrace)
+        Assert.Contains("at BelriRia.arReceiptForm6Layer.FormatDetailSection", sixLayer.StackTrace)
         invoice.Dispose()
     End Sub
 
