@@ -52,7 +52,8 @@ Public Class CashSaleTests
         Next
     End Sub
 
-    Private Function NewSale() As frmCashDetail
+    ''' <summary>A new sale of 100 less 5, saved through the tender window's chosen button.</summary>
+    Private Function SavedSale(ByVal cashGiven As String, ByVal tenderButton As String) As frmCashDetail
         Dim main As frmMain = WindowActions.ShownMain(_path)
         WindowActions.Click(main.RibbonBar6, main.itemCash)
         Dim list As frmCashMain = Application.OpenForms.OfType(Of frmCashMain)().Single()
@@ -62,16 +63,15 @@ Public Class CashSaleTests
         cash.txtNetAmount.Text = "100"
         cash.txtDiscountAmount.Text = "5"
         cash.txtCashDiscountAmount.Text = "0"
+        _cashGiven = cashGiven
+        _tenderButton = tenderButton
+        cash.SaveButton.PerformClick()
         Return cash
     End Function
 
     <Fact>
     Public Sub SaveAndPrintTakesTheTenderAndOpensTheSlipWindowForTheSale()
-        Dim cash As frmCashDetail = NewSale()
-        _cashGiven = "150"
-        _tenderButton = "btnSavePrint"
-
-        cash.SaveButton.PerformClick()
+        Dim cash As frmCashDetail = SavedSale("150", "btnSavePrint")
 
         Assert.Equal(150.0, AppFlags.CashAmount)
         Assert.Equal(50.0, AppFlags.ChangeAmount)
@@ -81,10 +81,7 @@ Public Class CashSaleTests
 
     <Fact>
     Public Sub TheSlipWindowsCashReceiptsReadTheLinesNumberAndDateOfTheSale()
-        Dim cash As frmCashDetail = NewSale()
-        _cashGiven = "150"
-        _tenderButton = "btnSaveReceipt"
-        cash.SaveButton.PerformClick()
+        Dim cash As frmCashDetail = SavedSale("150", "btnSaveReceipt")
         Dim slip As frmPrintSlip = PrintSlipFormHolder.PrintSlipForm
 
         ' The A4 receipt's page header stops at its first hidden font size, before the lines it
@@ -102,11 +99,7 @@ Public Class CashSaleTests
     <InlineData("80", "btnSavePrint")>
     <InlineData("150", "btnClose")>
     Public Sub NoSlipOpensForAPlainSaveTooLittleCashOrAClosedTender(cash As String, button As String)
-        Dim sale As frmCashDetail = NewSale()
-        _cashGiven = cash
-        _tenderButton = button
-
-        sale.SaveButton.PerformClick()
+        SavedSale(cash, button)
 
         Assert.Empty(Application.OpenForms.OfType(Of frmPrintSlip)())
     End Sub

@@ -38,24 +38,32 @@ Public Class ReceiptReportTests
         Return invoice
     End Function
 
+    ''' <summary>
+    ''' The invoice window's print under the settings record's paper and copy layout, several copies
+    ''' on one page, and the number a new invoice gets, whose first two characters the receipt
+    ''' numbers share; what stopped the print.
+    ''' </summary>
+    Private Shared Function PrintWith(paperSize As Integer, copies As Integer, ByRef invoice As frmInvoiceDetail) As Exception
+        RecordStore.Product.PrintSize = paperSize
+        RecordStore.Product.DefaultPrtCopies = copies
+        RecordStore.Product.ReceiptMultiCopy = ClsEnum.Yes
+        RecordStore.Product.NextInvoiceNo = 2601
+        Dim shown As frmInvoiceDetail = OpenInvoice()
+        invoice = shown
+        shown._invoiceIdTextBox.Text = "2605"
+        Return Record.Exception(Sub() shown.PrintButton.PerformClick())
+    End Function
+
     <Theory>
     <InlineData(0, 0, GetType(arReceiptNormal))>
     <InlineData(1, 1, GetType(arReceiptA4))>
     <InlineData(3, 3, GetType(arReceiptTaxA5))>
     Public Sub PrintRunsTheReceiptLayoutOfTheSettings(paperSize As Integer, copies As Integer, layout As Type)
-        ' The settings record: the paper, the copy layout, several copies on one page, and the
-        ' number a new invoice gets, whose first two characters the receipt numbers share.
-        RecordStore.Product.PrintSize = paperSize
-        RecordStore.Product.DefaultPrtCopies = copies
-        RecordStore.Product.ReceiptMultiCopy = ClsEnum.Yes
-        RecordStore.Product.NextInvoiceNo = 2601
-        Dim invoice As frmInvoiceDetail = OpenInvoice()
-        invoice._invoiceIdTextBox.Text = "2605"
-
+        Dim invoice As frmInvoiceDetail = Nothing
         ' The layout runs until its first hidden number stops it (an array sized from the hidden
         ' table), so the viewer is not reached here; what ran is the layout the settings pick,
         ' for the invoice window as the document printed.
-        Dim stopped As Exception = Record.Exception(Sub() invoice.PrintButton.PerformClick())
+        Dim stopped As Exception = PrintWith(paperSize, copies, invoice)
 
         Dim ranIn As String = stopped.StackTrace.Split(ChrW(10)).First(Function(frame) frame.Contains(" at BelriRia."))
         Assert.Contains(" at " & layout.FullName & ".", ranIn)
@@ -73,16 +81,10 @@ Public Class ReceiptReportTests
     <InlineData(1, 10, "PaperKind")>
     <InlineData(1, 11, "ShowValue")>
     Public Sub EachLayoutReadsItsPrintSettingsFromTheSettingsRecord(paperSize As Integer, copies As Integer, setting As String)
-        RecordStore.Product.PrintSize = paperSize
-        RecordStore.Product.DefaultPrtCopies = copies
-        RecordStore.Product.ReceiptMultiCopy = ClsEnum.Yes
-        RecordStore.Product.NextInvoiceNo = 2601
-        Dim invoice As frmInvoiceDetail = OpenInvoice()
-        invoice._invoiceIdTextBox.Text = "2605"
-
+        Dim invoice As frmInvoiceDetail = Nothing
         ' Each layout goes on until a hidden value or a later name stops it; the setting it reads
         ' first (the paper as a number where the normal-3 receipt takes a list's index) is found.
-        Dim stopped As Exception = Record.Exception(Sub() invoice.PrintButton.PerformClick())
+        Dim stopped As Exception = PrintWith(paperSize, copies, invoice)
 
         Assert.DoesNotContain("'" & setting & "'", stopped.Message)
         invoice.Dispose()
