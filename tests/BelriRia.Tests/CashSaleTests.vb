@@ -4,12 +4,13 @@ Imports Support
 
 ''' <summary>
 ''' The cash sale window as the cash list's add item opens it: its save goes through the tender
-''' window, whose buttons decide whether the sale is saved and whether the slip window opens.
+''' window, whose buttons decide whether the sale is saved and whether the slip window opens, and
+''' the slip window's cash receipts read the sale.
 ''' </summary>
 Public Class CashSaleTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
     Private ReadOnly _timer As New Timer() With {.Interval = 50}
     Private _tenderButton As String
@@ -51,7 +52,8 @@ Public Class CashSaleTests
         Next
     End Sub
 
-    Private Function NewSale() As frmCashDetail
+    ''' <summary>A new sale of 100 less 5, saved through the tender window's chosen button.</summary>
+    Private Function SavedSale(ByVal cashGiven As String, ByVal tenderButton As String) As frmCashDetail
         Dim main As frmMain = WindowActions.ShownMain(_path)
         WindowActions.Click(main.RibbonBar6, main.itemCash)
         Dim list As frmCashMain = Application.OpenForms.OfType(Of frmCashMain)().Single()
@@ -61,16 +63,15 @@ Public Class CashSaleTests
         cash.txtNetAmount.Text = "100"
         cash.txtDiscountAmount.Text = "5"
         cash.txtCashDiscountAmount.Text = "0"
+        _cashGiven = cashGiven
+        _tenderButton = tenderButton
+        cash.SaveButton.PerformClick()
         Return cash
     End Function
 
     <Fact>
     Public Sub SaveAndPrintTakesTheTenderAndOpensTheSlipWindowForTheSale()
-        Dim cash As frmCashDetail = NewSale()
-        _cashGiven = "150"
-        _tenderButton = "btnSavePrint"
-
-        cash.SaveButton.PerformClick()
+        Dim cash As frmCashDetail = SavedSale("150", "btnSavePrint")
 
         Assert.Equal(150.0, AppFlags.CashAmount)
         Assert.Equal(50.0, AppFlags.ChangeAmount)
@@ -78,16 +79,27 @@ Public Class CashSaleTests
         Assert.True(PrintSlipFormHolder.PrintSlipForm.Visible)
     End Sub
 
+    <Fact>
+    Public Sub TheSlipWindowsCashReceiptsReadTheLinesNumberAndDateOfTheSale()
+        Dim cash As frmCashDetail = SavedSale("150", "btnSaveReceipt")
+        Dim slip As frmPrintSlip = PrintSlipFormHolder.PrintSlipForm
+
+        ' The A4 receipt's page header stops at its first hidden font size, before the lines it
+        ' counts; the names it and the A5 receipt read are the sale's own lines, number and date.
+        Dim stopped As Exception = Record.Exception(Sub() slip.ReceiptButton.PerformClick())
+
+        Assert.Contains("at BelriRia.arCashReceiptTaxA4.OnPageHeaderChanged", stopped.StackTrace)
+        Assert.Same(cash.DetailGrid, ReportContext.ActiveDocument.ReceiptData)
+        Assert.Same(cash.txtCashNumber, ReportContext.ActiveDocument.frmRecibo.txtNumero)
+        Assert.Same(cash.dtpCashDate, ReportContext.ActiveDocument.frmRecibo.dtpFecha)
+    End Sub
+
     <Theory>
     <InlineData("150", "btnSave")>
     <InlineData("80", "btnSavePrint")>
     <InlineData("150", "btnClose")>
     Public Sub NoSlipOpensForAPlainSaveTooLittleCashOrAClosedTender(cash As String, button As String)
-        Dim sale As frmCashDetail = NewSale()
-        _cashGiven = cash
-        _tenderButton = button
-
-        sale.SaveButton.PerformClick()
+        SavedSale(cash, button)
 
         Assert.Empty(Application.OpenForms.OfType(Of frmPrintSlip)())
     End Sub
