@@ -8,7 +8,7 @@ Public Class frmBackupDB
     Private Const MC_DBConnection As String = "Database"
     Private Const MC_DatabaseFileName As String = "Source"
     ' The messages of a failed backup and the title of the source file dialog.
-    Private Const lg_WrongBackupDirectory As String = "The backup file there cannot be replaced. Please choose another folder."
+    Private Const lg_WrongBackupDirectory As String = "Wrong backup directory."
     Private Const lg_NotBackedup As String = "The database was not backed up."
     Private Const lg_BackupError As String = " - Backup error"
     Private Const lg_ChooseDB As String = "Choose the database file"
@@ -20,7 +20,9 @@ Public Class frmBackupDB
     End Sub
     ''' <summary>
     ''' This handler is wired to the destination browse button. The target path is the folder, then
-    ''' the source file name, then a time stamp, then a backslash and the file name again. The time
+    ''' the source file name, then a time stamp, then a separator and the file name again (a folder
+    ''' per backup, which Backup makes, holding the file under its own name). The path parts are split
+    ''' and joined on the system's separator, as the program holds its database path. The time
     ''' parts are not zero-padded, so 9:07:02 gives "972".
     ''' </summary>
     Private Sub btnBrowseSource_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseDestButton.Click
@@ -32,9 +34,9 @@ Public Class frmBackupDB
         If Not (BrowseFF.SelectedPath = Nothing) Then
             sdest = CReplaceText(SourceFileTextBox.Text)
             dest = BrowseFF.SelectedPath
-            ' Adds a trailing backslash so the file name joins on as a path.
-            If Strings.Right(dest, 1) <> "\" Then dest = dest & "\"
-            Dim mFName() = Split(sdest, "\")
+            ' Adds a trailing separator so the file name joins on as a path.
+            If Strings.Right(dest, 1) <> Path.DirectorySeparatorChar Then dest = dest & Path.DirectorySeparatorChar
+            Dim mFName() = Split(sdest, Path.DirectorySeparatorChar)
             Dim mNFile(13) As String
             mNFile(0) = dest
             mNFile(1) = mFName(mFName.Length - 1)
@@ -54,7 +56,7 @@ Public Class frmBackupDB
             mNFile(10) = CStr(i.Minute)
             h = h.Now
             mNFile(11) = CStr(h.Second)
-            mNFile(12) = "\"
+            mNFile(12) = Path.DirectorySeparatorChar
             mNFile(13) = mFName(mFName.Length - 1)
             FNm = String.Concat(mNFile)
             DestFileTextBox.Text = FNm
@@ -96,6 +98,10 @@ Public Class frmBackupDB
         ' The settings file path is the normalized application folder path with ".bak" appended.
         sFileDest = StringDateHelpers.NormalizeText(My.Application.Info.DirectoryPath) & ".bak"
         Try
+            ' The program's own database (read from Dbsource.ini at start, or saved by Locate DB) is
+            ' the one to back up: while it is held, a missing settings file starts empty, so the
+            ' branch below shows that path instead of putting a default in its place.
+            If Dir(sFileDest, FileAttribute.Normal) = "" AndAlso File.Exists(DatabaseModule.LabelText) Then File.Create(sFileDest).Close()
             If Dir(sFileDest, FileAttribute.Normal) <> "" Then
                 mFile.Load(sFileDest, False)
                 ' A database path already held in LabelText takes priority over the settings file.
@@ -131,7 +137,9 @@ Public Class frmBackupDB
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
-        Me.Dispose()
+        ' The result ends ShowDialog as a close does; Mono gives the main window back its clicks
+        ' only then, not when a shown dialog is just disposed.
+        Me.DialogResult = DialogResult.Cancel : Me.Dispose()
         GC.SuppressFinalize(Me)
     End Sub
 
@@ -168,6 +176,8 @@ Public Class frmBackupDB
                     Exit Sub
                 End Try
             End If
+            ' The stamped folder that Browse names is made first.
+            Directory.CreateDirectory(Path.GetDirectoryName(DestFileTextBox.Text))
             dest = System.IO.File.Create(DestFileTextBox.Text)
             ' The loop stops once the copy is as long as the source. An empty source gives an
             ' empty backup file, and the progress division never runs.

@@ -33,7 +33,9 @@ Public Class frmCalendar
         DatabaseModule.StartTime = CDate(BeginDatePicker.Text)
         DatabaseModule.EndTime = CDate(EndDatePicker.Text)
         DatabaseModule.IsInitialized = True
-        Me.Dispose()
+        ' The result ends ShowDialog as a close does; Mono gives the caller's windows back their
+        ' clicks only then, not when a shown dialog is just disposed or hidden.
+        Me.DialogResult = DialogResult.OK : Me.Dispose()
     End Sub
 
     Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click

@@ -57,8 +57,9 @@ Public Class frmCalendarEmployee
         DatabaseModule.IsInitialized = False
         ' A non-numeric selected value leaves EmployeeCode unchanged.
         If IsNumeric(EmployeeCombo.SelectedValue) Then AppFlags.EmployeeCode = CInt(EmployeeCombo.SelectedValue)
-        ' Hiding does not raise FormClosed, so the form is not disposed here.
-        Me.Hide()
+        ' The result ends ShowDialog as a close does (FormClosed then disposes the form); Mono gives
+        ' the caller's windows back their clicks only then, not when a shown dialog is just hidden.
+        Me.DialogResult = DialogResult.OK : Me.Hide()
     End Sub
     Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click
         DatabaseModule.IsInitialized = False

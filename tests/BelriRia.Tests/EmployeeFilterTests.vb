@@ -4,12 +4,12 @@ Imports Support
 
 ''' <summary>
 ''' The employee window's Filter button and the period-and-employee window it shows
-''' (frmCalendarEmployee), on a database file of each test's own.
+''' (frmCalendarEmployee), on a copy of the shipped database with two employees in it.
 ''' </summary>
 Public Class EmployeeFilterTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _db As New clsDataBase()
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
     Private ReadOnly _employeeCode As Integer = AppFlags.EmployeeCode
@@ -18,7 +18,6 @@ Public Class EmployeeFilterTests
     Public Sub New()
         DatabaseModule.OpenConnection(_path)
         AddHandler Application.ThreadException, _onError
-        _db.DoSQL("CREATE TABLE Employees (EmployeeID INTEGER PRIMARY KEY, EmployeeFirstName TEXT, EmployeeLastName TEXT)")
         _db.DoSQL("INSERT INTO Employees VALUES (4, 'Ann', 'Lee')")
         _db.DoSQL("INSERT INTO Employees VALUES (9, 'Bee', 'Ray')")
     End Sub
@@ -79,6 +78,24 @@ Public Class EmployeeFilterTests
         Assert.Equal(9, AppFlags.EmployeeCode)
         Assert.Equal(#1/5/2026#, DatabaseModule.StartTime)
         Assert.Equal(#1/20/2026#, DatabaseModule.EndTime)
+    End Sub
+
+    ''' <summary>
+    ''' OK hands the main window back its clicks (under Mono a dialog that is only hidden leaves the
+    ''' windows that ShowDialog disabled as they are), so the next Filter shows the window again.
+    ''' </summary>
+    <Fact>
+    Public Sub FilterShowsThePeriodWindowAgainAfterItsOK()
+        Dim shown As Integer = 0
+
+        For i As Integer = 1 To 2
+            Filtered(Sub(dialog)
+                         shown += 1
+                         dialog.OkButton.PerformClick()
+                     End Sub)
+        Next
+
+        Assert.Equal(2, shown)
     End Sub
 
     <Fact>
