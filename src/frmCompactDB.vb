@@ -91,8 +91,9 @@ Public Class frmCompactDB
             If StringDateHelpers.CanOpenFile(Me.SourceFileTextBox.Text) Then
                 Dim result1 As DialogResult = MessageBox.Show(PubTranslate.Translate(41925), PubTranslate.Translate(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
-                ' Take the directory of the selected database
-                sParts = Split(Me.SourceFileTextBox.Text, "\", -1, CompareMethod.Binary)
+                ' Take the directory of the selected database (split and joined on the system's
+                ' separator, as the program holds its database path)
+                sParts = Split(Me.SourceFileTextBox.Text, IO.Path.DirectorySeparatorChar, -1, CompareMethod.Binary)
                 _sDataBase = ""
                 ' Stops one short of the last part, so the file name is dropped. For example,
                 ' "C:\Data\bill.mdb" gives "C:\Data".
@@ -100,12 +101,12 @@ Public Class frmCompactDB
                     If i = 0 Then
                         _sDataBase = sParts(0)
                     Else
-                        _sDataBase = _sDataBase & "\" & sParts(i)
+                        _sDataBase = _sDataBase & IO.Path.DirectorySeparatorChar & sParts(i)
                     End If
                 Next
                 ' The temporary file name is appended directly, so the directory must end in a
-                ' backslash. The example above becomes "C:\Data\".
-                If Strings.Right(_sDataBase, 1) <> "\" Then _sDataBase = _sDataBase & "\"
+                ' separator. The example above becomes "C:\Data\".
+                If Strings.Right(_sDataBase, 1) <> IO.Path.DirectorySeparatorChar Then _sDataBase = _sDataBase & IO.Path.DirectorySeparatorChar
                 CompactDB()
             End If
         End If

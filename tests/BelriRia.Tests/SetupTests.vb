@@ -6,9 +6,10 @@ Imports Support
 
 ''' <summary>
 ''' The Setup tab's windows: locating the database (Dbsource.ini in the program's folder, then the
-''' sign-in), backing it up, compacting it through the JRO stand-in, the print margins, and the
-''' company setup's rules that run with the hidden texts empty. Each test works in a temp folder of
-''' its own; the settings files that the windows keep beside the program are removed after it.
+''' sign-in), backing up and compacting the database that the program holds (through the JRO
+''' stand-in), the print margins, and the company setup's rules that run with the hidden texts
+''' empty. Each test works in a temp folder of its own, on copies of the shipped database; the
+''' settings files that the windows keep beside the program are removed after it.
 ''' </summary>
 Public Class SetupTests
     Implements IDisposable
@@ -21,16 +22,19 @@ Public Class SetupTests
     ' SettingsStore keeps the margins under the program's product name.
     Private Shared ReadOnly MarginKey As String = "Software\VB and VBA Program Settings\" & GetType(SettingsStore).Assembly.GetCustomAttribute(Of AssemblyProductAttribute)().Product & "\Margin"
     Private ReadOnly _savedMargins As String() = {SettingsStore.ReadValue("Margin", "Top5Layer2", Nothing), SettingsStore.ReadValue("Margin", "Top6Layer2", Nothing)}
+    ' The start window that closing Backup and Compact brings back reports its layout errors through
+    ' the message loop's handler, as it does for the user.
+    Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) Return
+
+    Public Sub New()
+        AddHandler Application.ThreadException, _onError
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Closing the backup and compact windows brings back the start window inside the main window.
-        With Global.BelriRia.My.MyProject.Forms
-            .frmStartControl = Nothing
-            .frmMain = Nothing
-            .frmLogin = Nothing
-            .frmInvoiceDetail = Nothing
-        End With
+        WindowActions.CloseAll()
         DatabaseModule.Connection?.Close()
+        RemoveHandler Application.ThreadException, _onError
         DatabaseModule.LabelText = _label
         AppFlags.Top5Layer1 = _margins(0) : AppFlags.Top5Layer2 = _margins(1) : AppFlags.Top6Layer1 = _margins(2) : AppFlags.Top6Layer2 = _margins(3)
         Using margin As RegistryKey = Registry.CurrentUser.OpenSubKey(MarginKey, True)
@@ -56,21 +60,62 @@ Public Class SetupTests
         IO.File.WriteAllLines(file, {"[Database]", "Source=" & source})
     End Sub
 
+    ''' <summary>A copy of the shipped database in the test's folder, under the given name.</summary>
+    Private Function DatabaseIn(ByVal name As String) As String
+        Dim file As String = Path.Combine(_dir, name)
+        IO.File.Move(WindowActions.DatabaseCopy(), file)
+        Return file
+    End Function
+
+    ''' <summary>
+    ''' The main window as the program starts it, on its Setup tab: Dbsource.ini beside the program
+    ''' names a Billxpress.mdb (written as the build writes it), and the window's Load reads it into
+    ''' the path the program holds (DatabaseModule.LabelText).
+    ''' </summary>
+    Private Function MainOnItsDatabase() As frmMain
+        Dim database As String = DatabaseIn("Billxpress.mdb")
+        WriteSettings(_ini, database)
+        Dim main As frmMain = Nothing
+        ' Its settings query is a hidden string; the message about it is closed as the user would.
+        ClosingDialogs(Sub() main = WindowActions.ShownMain(database))
+        main.RibbonControl1.SelectedRibbonTabItem = main.RibbonTabItem3
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' Answers Mono's folder dialog (a CommonDialog's DialogForm) by choosing the folder and OK.
+    ''' </summary>
+    Private Shared Function ChooseFolder(ByVal window As Form, ByVal folder As String) As Boolean
+        Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+        If window.GetType().Name <> "DialogForm" Then Return False
+        Dim dialog As FolderBrowserDialog = TryCast(window.GetType().GetField("owner", Flags).GetValue(window), FolderBrowserDialog)
+        If dialog Is Nothing Then Return False
+        dialog.SelectedPath = folder
+        CType(GetType(FolderBrowserDialog).GetField("okButton", Flags).GetValue(dialog), Button).PerformClick()
+        Return True
+    End Function
+
     Private Shared Sub Raise(ByVal box As Control, ByVal handler As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {e})
     End Sub
 
     ''' <summary>
     ''' Runs the action while a timer closes each modal window it shows (message boxes, the sign-in,
-    ''' the progress window), as the user's OK would; gives their titles in order.
+    ''' the progress window), as the user's OK would, unless the answer takes the window (it then
+    ''' acts on it once, as the user would); gives the closed windows' titles in order.
     ''' </summary>
-    Private Shared Function ClosingDialogs(ByVal action As Action) As List(Of String)
+    Private Shared Function ClosingDialogs(ByVal action As Action, Optional ByVal answer As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Dim titles As New List(Of String)
+        Dim answered As New HashSet(Of Form)
         Using closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
-                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                                            titles.Add(box.Text)
-                                            box.Close()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not answered.Contains(f)).ToList()
+                                            If answer IsNot Nothing AndAlso answer(box) Then
+                                                answered.Add(box)
+                                            Else
+                                                titles.Add(box.Text)
+                                                box.Close()
+                                            End If
                                         Next
                                     End Sub
             closer.Start()
@@ -151,32 +196,72 @@ Public Class SetupTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Setup, Backup: the window shows the database that the program holds, Browse names a folder
+    ''' after the file and the time inside the chosen one, and Backup writes the copy there under the
+    ''' file's own name.
+    ''' </summary>
     <Fact>
-    Public Sub BackupCopiesTheDatabaseOverAnEarlierCopy()
-        Dim source As String = NewFile("Billxpress.mdb", Enumerable.Range(0, 3000).Select(Function(i) CByte(i Mod 251)).ToArray())
-        Dim target As String = NewFile("Backup.mdb", {1, 2, 3})
-        WriteSettings(_bak, source)
-        DatabaseModule.LabelText = ""
-        Dim window As New frmBackupDB()
-        Dim titles As List(Of String) = ClosingDialogs(Sub()
-                                                           window.Show()
-                                                           Assert.Equal(source, window.SourceFileTextBox.Text)
-                                                           ' The path that the folder dialog builds.
-                                                           window.DestFileTextBox.Text = target
-                                                           window.BackupButton.PerformClick()
-                                                       End Sub)
+    Public Sub BackupFromTheRibbonCopiesTheProgramsDatabaseIntoTheChosenFolder()
+        Dim main As frmMain = MainOnItsDatabase()
+        Dim held As String = DatabaseModule.LabelText
+        Dim chosen As String = Directory.CreateDirectory(Path.Combine(_dir, "Backups")).FullName
+        Dim shownSource As String = Nothing
+        Dim titles As List(Of String) = ClosingDialogs(
+            Sub() WindowActions.Click(main.RibbonBar3, main.itemBackup),
+            Function(window)
+                Dim backup As frmBackupDB = TryCast(window, frmBackupDB)
+                If backup Is Nothing Then Return ChooseFolder(window, chosen)
+                shownSource = backup.SourceFileTextBox.Text
+                ' A backup that does not run leaves the window open; the user then closes it.
+                backup.BeginInvoke(Sub()
+                                       backup.BrowseDestButton.PerformClick()
+                                       backup.BackupButton.PerformClick()
+                                       If Not backup.IsDisposed Then backup.Close()
+                                   End Sub)
+                Return True
+            End Function)
 
+        Assert.Equal(held, shownSource)
         Assert.Equal({"Backup"}, titles)
-        Assert.Equal(File.ReadAllBytes(source), File.ReadAllBytes(target))
-        Assert.True(window.IsDisposed)
+        Dim copy As String = Directory.GetFiles(chosen, "*", SearchOption.AllDirectories).Single()
+        Assert.Equal("Billxpress.mdb", Path.GetFileName(copy))
+        Assert.StartsWith("Billxpress.mdb_" & Now.Year & "_", Path.GetFileName(Path.GetDirectoryName(copy)))
+        Assert.Equal(chosen, Path.GetDirectoryName(Path.GetDirectoryName(copy)))
+        Assert.Equal(File.ReadAllBytes(held), File.ReadAllBytes(copy))
+        Assert.Equal(held, DatabaseModule.LabelText)
+    End Sub
+
+    ''' <summary>
+    ''' Backup's Close gives the main window back its clicks (under Mono a shown dialog that is only
+    ''' disposed leaves the windows that ShowDialog disabled as they are), so Backup opens again.
+    ''' </summary>
+    <Fact>
+    Public Sub BackupsCloseGivesTheMainWindowBackItsClicks()
+        Dim main As frmMain = MainOnItsDatabase()
+        Dim shown As Integer = 0
+
+        For i As Integer = 1 To 2
+            ClosingDialogs(Sub() WindowActions.Click(main.RibbonBar3, main.itemBackup),
+                           Function(window)
+                               Dim backup As frmBackupDB = TryCast(window, frmBackupDB)
+                               If backup Is Nothing Then Return False
+                               shown += 1
+                               backup.BeginInvoke(Sub() backup.CloseButton.PerformClick())
+                               Return True
+                           End Function)
+        Next
+
+        Assert.Equal(2, shown)
+        Assert.True(main.Enabled)
     End Sub
 
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
     Public Sub BackupWithoutASourceOrATargetAsksForItAndCopiesNothing(ByVal noSource As Boolean)
-        WriteSettings(_bak, NewFile("Billxpress.mdb", {7}))
-        DatabaseModule.LabelText = ""
+        ' The database that the program holds, as Locate DB saves it.
+        DatabaseModule.LabelText = NewFile("Billxpress.mdb", {7})
         Dim target As String = Path.Combine(_dir, "Backup.mdb")
         Using window As New frmBackupDB()
             Dim titles As List(Of String) = ClosingDialogs(Sub()
@@ -191,32 +276,49 @@ Public Class SetupTests
         Assert.False(File.Exists(target))
     End Sub
 
+    ''' <summary>
+    ''' Setup, Compact (Yes to its question): the database that the program holds, chosen in the
+    ''' window as Browse hands it on this system, is written back smaller with its rows, under its
+    ''' own name in its own folder.
+    ''' </summary>
     <Fact>
-    Public Sub CompactWritesTheDatabaseBackSmallerWithItsRows()
-        Dim db As String = NewFile("Billing.mdb")
-        DatabaseModule.OpenConnection(db)
+    Public Sub CompactFromTheRibbonShrinksTheProgramsDatabaseInItsPlace()
+        Dim main As frmMain = MainOnItsDatabase()
+        Dim held As String = DatabaseModule.LabelText
         Dim data As New clsDataBase()
-        data.DoSQL("CREATE TABLE Item (Name TEXT)")
-        data.DoSQL("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 2000) INSERT INTO Item SELECT printf('%0500d', i) FROM n")
-        data.DoSQL("DELETE FROM Item WHERE rowid > 1")
-        Dim before As Long = New FileInfo(db).Length
-        Dim window As New frmCompactDB()
-        ' The progress window and the done message are closed as the user would.
-        ClosingDialogs(Sub()
-                           window.Show()
-                           ' The path as the file dialog gives it on the program's own system.
-                           window.SourceFileTextBox.Text = db.Replace("/", "\")
-                           window.CompactButton.PerformClick()
-                       End Sub)
+        ' Rows entered and deleted again leave free pages for the compaction to drop.
+        For i As Integer = 1 To 200
+            data.DoSQL("INSERT INTO Employees (EmployeeFirstName) VALUES ('" & New String("x"c, 2000) & "')")
+        Next
+        data.DoSQL("DELETE FROM Employees WHERE EmployeeID > 1")
+        Dim before As Long = New FileInfo(held).Length
+        ClosingDialogs(Sub() WindowActions.Click(main.RibbonBar3, main.itemCompact),
+                       Function(window)
+                           Dim yes As Button = window.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                           If yes IsNot Nothing Then yes.PerformClick()
+                           Dim compact As frmCompactDB = TryCast(window, frmCompactDB)
+                           If compact IsNot Nothing Then
+                               compact.SourceFileTextBox.Text = held
+                               ' A compaction that fails leaves the window open; the user then closes it.
+                               compact.BeginInvoke(Sub()
+                                                       compact.CompactButton.PerformClick()
+                                                       If Not compact.IsDisposed Then compact.Close()
+                                                   End Sub)
+                           End If
+                           ' The progress window closes itself.
+                           Return yes IsNot Nothing OrElse compact IsNot Nothing OrElse TypeOf window Is frmProgressUpdate
+                       End Function)
 
-        Assert.True(New FileInfo(db).Length < before)
-        Assert.Equal(1L, data.RecordCount("SELECT * FROM Item"))
-        Assert.Equal({db}, Directory.GetFiles(_dir))
-        Assert.True(window.IsDisposed)
+        Assert.True(New FileInfo(held).Length < before)
+        Assert.Equal(1L, data.RecordCount("SELECT * FROM Employees"))
+        Assert.Equal({held}, Directory.GetFiles(_dir))
+        Assert.True(main.Enabled)
     End Sub
 
     <Fact>
     Public Sub CompactWithNoDatabaseChosenAsksForOne()
+        ' The program's connection, which the window closes before it compacts.
+        DatabaseModule.OpenConnection(DatabaseIn("Billxpress.mdb"))
         Using window As New frmCompactDB()
             Dim titles As List(Of String) = ClosingDialogs(Sub()
                                                                window.Show()
@@ -293,7 +395,7 @@ Public Class SetupTests
     ''' reports its error in a message that the closer answers.
     ''' </summary>
     Private Function ShownCompanySetup() As frmCompanySetup
-        DatabaseModule.OpenConnection(NewFile("Company.mdb"))
+        DatabaseModule.OpenConnection(DatabaseIn("Company.mdb"))
         Dim window As New frmCompanySetup()
         ClosingDialogs(AddressOf window.Show)
         Return window
