@@ -4,14 +4,14 @@ Imports Support
 
 ''' <summary>
 ''' The dialogs that windows show under names no file of the first commit declares, each as its
-''' caller shows it from its button: the date range window, the master list window, the message
-''' window and the employee period window, and what each hands back to its caller.
+''' caller shows it from its button: the date range window, the master list window and the start
+''' window's to-invoice dialogs, what each hands back to its caller, and that each gives its
+''' caller's windows back their clicks; on a copy of the shipped database.
 ''' </summary>
 Public Class DialogTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
-    Private ReadOnly _db As New clsDataBase()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
 
     Public Sub New()
@@ -93,43 +93,77 @@ Public Class DialogTests
     End Sub
 
     ''' <summary>
-    ''' The supplier window with its state box holding a text, on a state table of one entry. Every
-    ''' list query of the master list window is a hidden string, and its Load stops at the first of
-    ''' them, so the list shows the query that ran before it: here the state list's own.
+    ''' OK hands the main window back its clicks (under Mono a shown dialog that is only disposed
+    ''' leaves the windows that ShowDialog disabled as they are), so the date button shows the date
+    ''' range again.
     ''' </summary>
-    Private Function SupplierWithStates() As frmSupplier
-        _db.DoSQL("CREATE TABLE tblState (StateID INTEGER PRIMARY KEY, StateName TEXT)")
-        _db.DoSQL("INSERT INTO tblState (StateName) VALUES ('Ontario')")
-        DatabaseModule.SqlText = "SELECT StateID, StateName FROM tblState"
+    <Fact>
+    Public Sub TheDateRangeShowsAgainAfterItsOK()
+        Dim list As frmReceivedMain = ReceivedList()
+        Dim shown As Integer = 0
+
+        For i As Integer = 1 To 2
+            Answer(Of frmCalendar)(Sub(window)
+                                       shown += 1
+                                       window.OkButton.PerformClick()
+                                   End Sub,
+                                   Sub() Record.Exception(Sub() list.FilterDateBtn.PerformClick()))
+        Next
+
+        Assert.Equal(2, shown)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the start window's tile and closes the dialog it shows with its own close item; gives
+    ''' back the main window.
+    ''' </summary>
+    Private Function MainAfterTheTilesDialog(Of T As Form)(ByVal tile As String, ByVal closeItem As Func(Of T, DevComponents.DotNetBar.BaseItem)) As frmMain
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
+        Assert.NotNull(Answer(Of T)(Sub(dialog) MainWindowSession.Click(closeItem(dialog)), Sub() WindowActions.ClickTile(tile)))
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' The quotation and cash to invoice dialogs' close items give the main window back its clicks
+    ''' (under Mono a shown dialog that is only disposed leaves it disabled).
+    ''' </summary>
+    <Fact>
+    Public Sub TheQuotationToInvoiceCloseHandsTheMainWindowBack()
+        Assert.True(MainAfterTheTilesDialog(Of frmQuotationToInvoice)("QUOTATION TO INVOICE", Function(dialog) dialog.btnClose).Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TheCashToInvoiceExitHandsTheMainWindowBack()
+        Assert.True(MainAfterTheTilesDialog(Of frmCashToInvoice)("CASH TO INVOICE", Function(dialog) dialog.btnExit).Enabled)
+    End Sub
+
+    ''' <summary>
+    ''' The supplier window's state button shows the master list window. Every list query of that
+    ''' window is a hidden string, so its Load finds no rows and nothing can be saved to a list:
+    ''' Escape hands the supplier window back with its state box as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub TheSuppliersStateButtonOpensTheMasterListWhoseHiddenQueryListsNothing()
         Dim supplier As New frmSupplier()
         supplier.Show()
         ' Load locks the entry boxes until New is clicked, and New's state comes from hidden
         ' numbers; they are unlocked as New would.
         supplier.GroupBox1.Enabled = True
         supplier.cmbState.Text = "Old"
-        Return supplier
-    End Function
-
-    Private Function States() As String
-        Return CStr(_db.ExecuteScalarSQL("SELECT group_concat(StateName, ',') FROM (SELECT StateName FROM tblState ORDER BY StateID)"))
-    End Function
-
-    <Fact>
-    Public Sub TheSuppliersStateButtonOpensTheMasterListWhereANewEntryIsSavedAndTheCallerReloadsItsBox()
-        Dim supplier As frmSupplier = SupplierWithStates()
         DatabaseModule.IsReaderOpen = False
+        Dim rows As Integer = -1
 
-        Answer(Of frmManageDetail)(
-            Sub(list)
-                WindowActions.KeyDown(list, Keys.F3)
-                list.txtDescription.Text = "Quebec"
-                WindowActions.KeyDown(list, Keys.F4)
-                WindowActions.KeyDown(list, Keys.Escape)
+        Dim list As frmManageDetail = Answer(Of frmManageDetail)(
+            Sub(window)
+                rows = window.grdManage.RowCount
+                WindowActions.KeyDown(window, Keys.Escape)
             End Sub,
             Sub() Record.Exception(Sub() supplier.btnProvince.PerformClick()))
 
-        Assert.Equal("Ontario,Quebec", States())
-        Assert.True(DatabaseModule.IsReaderOpen)
-        Assert.Equal("", supplier.cmbState.Text)
+        Assert.NotNull(list)
+        Assert.Equal(0, rows)
+        Assert.False(DatabaseModule.IsReaderOpen)
+        Assert.Equal("Old", supplier.cmbState.Text)
     End Sub
 End Class
