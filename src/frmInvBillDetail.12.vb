@@ -24,11 +24,12 @@ Partial Public Class frmInvBillDetail
     End Sub
 
     ''' <summary>
-    ''' A double-click on the first column's header opens the caption and font window on it
-    ''' (language "0": the first-language view).
+    ''' A double-click on the header of the first column the grid shows (column 0, the item code, is
+    ''' hidden) opens the caption and font window on the grid's column 0 (language "0": the
+    ''' first-language view).
     ''' </summary>
     Private Sub EditDetailCaption(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ItemsGrid.ColumnHeaderMouseDoubleClick
-        If e.ColumnIndex <> 0 Then Exit Sub
+        If e.ColumnIndex <> ItemsGrid.Columns.Cast(Of DataGridViewColumn)().First(Function(column) column.Visible).Index Then Exit Sub
         DatabaseModule.Caption = "0"
         Dim detail As New frmDetail()
         detail.ShowDialog(Me)

@@ -61,15 +61,31 @@ Public Class BillTests
         Assert.NotEmpty(_session.Messages.Shown)
     End Sub
 
+    ''' <summary>
+    ''' A double-click on the header of the bill grid's first shown column opens the caption window
+    ''' (frmDetail) on the grid's column 0 (the hidden item code); its Load shows that column's
+    ''' caption and its OK writes the typed caption back to the grid.
+    ''' </summary>
     <Fact>
-    Public Sub DoubleClickingTheFirstColumnHeaderOpensTheCaptionWindowOnIt()
+    Public Sub DoubleClickingTheFirstShownHeaderOpensTheCaptionWindowWhoseOKRenamesTheColumn()
         Dim bill As frmInvBillDetail = OpenBillFromTheList()
-        Dim caption As String = bill.DetailGrid.Columns(0).HeaderText
+        Dim shown As DataGridViewColumn = bill.DetailGrid.Columns.Cast(Of DataGridViewColumn)().First(Function(column) column.Visible)
+        Dim loaded As String = Nothing
 
-        Using answers As New ModalAnswers()
-            GetType(DataGridView).GetMethod("OnColumnHeaderMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bill.DetailGrid, New Object() {New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
-            Assert.Equal({"frmDetail"}, answers.Shown)
+        Using typing As New Timer() With {.Interval = 50}
+            AddHandler typing.Tick, Sub()
+                                        Dim detail As frmDetail = Application.OpenForms.OfType(Of frmDetail)().FirstOrDefault()
+                                        If detail Is Nothing Then Return
+                                        typing.Stop()
+                                        loaded = detail.DetailText.Text
+                                        detail.DetailText.Text = " Item code "
+                                        detail.OkButton.PerformClick()
+                                    End Sub
+            typing.Start()
+            GetType(DataGridView).GetMethod("OnColumnHeaderMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bill.DetailGrid, New Object() {New DataGridViewCellMouseEventArgs(shown.Index, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
         End Using
-        Assert.Equal(caption.Trim(), bill.DetailGrid.Columns(0).HeaderText)
+
+        Assert.Equal("itemcd", loaded)
+        Assert.Equal("Item code", bill.DetailGrid.Columns(0).HeaderText)
     End Sub
 End Class
