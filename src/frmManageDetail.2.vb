@@ -20,7 +20,7 @@ Partial Public Class frmManageDetail
     Friend WithEvents CloseItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents DescriptionLabel2 As System.Windows.Forms.Label
 
-    Private Sub SearchTextChanged(sender As Object, e As EventArgs)
+    Private Sub SearchTextChanged(sender As Object, e As EventArgs) Handles SearchTextBox.TextChanged
         Dim str As String = SearchTextBox.Text
     End Sub
 

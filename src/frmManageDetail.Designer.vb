@@ -219,6 +219,8 @@ Partial Class frmManageDetail
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+        ' The search box under the name that the window's search handler reads.
+        Me.SearchTextBox = Me.txtCode
     End Sub
 
     Friend WithEvents p1 As System.Windows.Forms.Panel

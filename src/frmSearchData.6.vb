@@ -22,7 +22,7 @@ Partial Public Class frmSearchData
 
     End Sub
 
-    Private Sub HandleRecordCountCheck(sender As Object, e As EventArgs)
+    Private Sub HandleRecordCountCheck(sender As Object, e As EventArgs) Handles dgvData.DataSourceChanged
         If (grdView.RowCount > 0) = True Then
 
         End If
