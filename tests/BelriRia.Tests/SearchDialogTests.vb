@@ -12,7 +12,7 @@ Imports Support
 Public Class SearchDialogTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _messages As New MessageBoxAnswers()
 
     Public Sub New()
@@ -98,12 +98,13 @@ End Class
 
 ''' <summary>
 ''' The invoice pick (frmInvoiceData) as the invoice list's copies button shows it: the invoices it
-''' lists from its own tables, its pick key, and the invoice window it opens.
+''' lists from its own tables (seeded into a copy of the shipped database), its pick key, and the
+''' invoice window it opens.
 ''' </summary>
 Public Class InvoicePickTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _messages As New MessageBoxAnswers()
     ' The invoice window that Display opens reads tax codes with SQL that names no table; a
     ' message loop's handler reports it, as it does for the user.
@@ -114,10 +115,6 @@ Public Class InvoicePickTests
         AddHandler Application.ThreadException, _onError
         Dim main As frmMain = WindowActions.ShownMain(_path)
         Dim db As New clsDataBase()
-        db.DoSQL("CREATE TABLE TBLINVOICES (ID INTEGER, Barcode TEXT, PaymentTermDays INTEGER, InvoiceNumber TEXT, ClientName TEXT, VoidReference TEXT, InvoiceDate TEXT, DueDate TEXT, InvoiceTotal REAL, CurrentSums REAL, BusinessPartnerID INTEGER, FiscalPeriodID INTEGER, IsClosed INTEGER, IsVoid INTEGER, CurrencyID INTEGER, DocumentTypeID INTEGER, DocTypeID TEXT)")
-        db.DoSQL("CREATE TABLE TBLBUSINESSPARTNER (ID INTEGER, CreditLimit REAL, CompanyName TEXT)")
-        db.DoSQL("CREATE TABLE CURRENCIES (ID INTEGER, CurrencyShortName TEXT)")
-        db.DoSQL("CREATE TABLE TAXDOCUMENTS (ID INTEGER, DocumentDescription TEXT)")
         db.DoSQL("INSERT INTO TBLBUSINESSPARTNER VALUES (7, 500, 'Rama Trading')")
         ' The list shows the invoices of the kind the program keeps in its defaults (0 here).
         For Each row As String In {"1, 'INV-1', '0'", "2, 'INV-2', '0'", "3, 'QUO-3', '1'"}
