@@ -96,7 +96,7 @@ Partial Public Class frmCashToInvoice
             End If
             DatabaseModule.IsDataLoaded = True
             DatabaseModule.IsUpdating = True
-            DatabaseModule.IsFiltered = False
+            DatabaseModule.IsFiltered = True
             ShowInvoiceDetail()
             Me.Close()
         End If

@@ -99,6 +99,11 @@ Partial Public Class frmInvoiceDetail
     End Sub
     Private Sub ClearFormClick(sender As Object, e As EventArgs) Handles btnNew.Click
         StringDateHelpers.ClearInputLanguages()
+        ' A new invoice: the boxes emptied, the lines taken off and the key cleared, so that the
+        ' next save adds a row.
+        BLL.ClearForm(Me)
+        _dataGridView.Rows.Clear()
+        _invoiceId = 0
     End Sub
 
 #End Region

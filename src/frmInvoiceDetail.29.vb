@@ -12,6 +12,12 @@ Partial Public Class frmInvoiceDetail
     ''' </summary>
     Private Const InvoiceHeaderColumns As String = "InvoiceNo, InvoiceDate, CustomerName, Address, NetTotal, Discount, VatRate, Vat, RoundOff, GrandTotal, Remarks, BatchType, ParentID"
     Private Shared ReadOnly InvoiceLineColumns As String() = {"SrNo", "ProductName", "Description", "Narration", "MRP", "Price", "TaxCode", "Qty", "Pcs", "DiscPer", "TaxVal", "TaxAmt", "Amount", "hsn", "IsFreeItem"}
+    ''' <summary>
+    ''' The line values that the window works out in its col_ columns (a line's quantity, price and
+    ''' tax are read there and its amount and tax written there, and the totals add up the gross
+    ''' values): each is saved from that column under the name it is saved by.
+    ''' </summary>
+    Private Shared ReadOnly InvoiceLineSources As New Dictionary(Of String, String) From {{"Qty", "col_Qty"}, {"Price", "col_UnitPrice"}, {"TaxVal", "col_TaxPercent"}, {"TaxAmt", "col_TaxAmt"}, {"Amount", "col_GrossValue"}}
 
     ''' <summary>
     ''' Saves the invoice on the screen: its header from the window's boxes (a new invoice, one
@@ -33,12 +39,14 @@ Partial Public Class frmInvoiceDetail
             RunInvoiceSql("UPDATE Invoice SET " & InvoiceHeaderColumns.Replace(",", " = ?,") & " = ? WHERE InvoiceID = ?", header.Concat({CObj(_invoiceId)}).ToArray())
             RunInvoiceSql("DELETE FROM InvoiceDetail WHERE InvoiceID = ?", _invoiceId)
         End If
-        ' The line columns that the grid has under these names are written.
-        Dim lineColumns As String() = InvoiceLineColumns.Where(Function(c) _dataGridView.Columns.Contains(c)).ToArray()
+        ' The line columns that the grid has under these names (or works out in its col_ columns)
+        ' are written.
+        Dim source As Func(Of String, String) = Function(c) If(InvoiceLineSources.ContainsKey(c), InvoiceLineSources(c), c)
+        Dim lineColumns As String() = InvoiceLineColumns.Where(Function(c) _dataGridView.Columns.Contains(source(c))).ToArray()
         Dim lineSql As String = "INSERT INTO InvoiceDetail (InvoiceID" & String.Concat(lineColumns.Select(Function(c) ", " & c)) & ") VALUES (?" & String.Concat(lineColumns.Select(Function(c) ", ?")) & ")"
         For Each row As DataGridViewRow In _dataGridView.Rows
             If row.IsNewRow Then Continue For
-            RunInvoiceSql(lineSql, New Object() {_invoiceId}.Concat(lineColumns.Select(Function(c) row.Cells(c).Value)).ToArray())
+            RunInvoiceSql(lineSql, New Object() {_invoiceId}.Concat(lineColumns.Select(Function(c) row.Cells(source(c)).Value)).ToArray())
         Next
         HandleSaveClick(sender, e)
     End Sub

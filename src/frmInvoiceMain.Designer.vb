@@ -199,39 +199,39 @@ Partial Class frmInvoiceMain
         '
         Me.btnItemShowAll.BeginGroup = True
         Me.btnItemShowAll.Name = "btnItemShowAll"
-        Me.btnItemShowAll.Text = "Group All"
+        Me.btnItemShowAll.Text = ""
         '
         'btnItemReportSale
         '
         Me.btnItemReportSale.Name = "btnItemReportSale"
-        Me.btnItemReportSale.Text = "Sale Report"
+        Me.btnItemReportSale.Text = ""
         '
         'btnItemReportSaleTax
         '
         Me.btnItemReportSaleTax.Name = "btnItemReportSaleTax"
-        Me.btnItemReportSaleTax.Text = "Sale Tax Report"
+        Me.btnItemReportSaleTax.Text = ""
         '
         'btnReportSaleDate
         '
         Me.btnReportSaleDate.Name = "btnReportSaleDate"
-        Me.btnReportSaleDate.Text = "Product Sale"
+        Me.btnReportSaleDate.Text = ""
         '
         'itemExport
         '
         Me.itemExport.AutoExpandOnClick = True
         Me.itemExport.Name = "itemExport"
         Me.itemExport.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemExportXLS, Me.itemExportHTML})
-        Me.itemExport.Text = "Export"
+        Me.itemExport.Text = ""
         '
         'itemExportXLS
         '
         Me.itemExportXLS.Name = "itemExportXLS"
-        Me.itemExportXLS.Text = "Excel"
+        Me.itemExportXLS.Text = ""
         '
         'itemExportHTML
         '
         Me.itemExportHTML.Name = "itemExportHTML"
-        Me.itemExportHTML.Text = "HTML"
+        Me.itemExportHTML.Text = ""
         '
         'btnPreviousInv
         '

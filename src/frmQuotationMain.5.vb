@@ -114,8 +114,8 @@ Partial Public Class frmQuotationMain
             End If
         End If
 
-        ' A new quotation takes the number after the saved ones.
-        RecordStore.Defaults.QuotationNo = _database.Exec_Count("Select Count(ID) From QOTHD") + 1
+        ' A new quotation takes the number after the highest saved one (1 when none is saved).
+        RecordStore.Defaults.QuotationNo = _database.SetupAutoID("Select Max(ID) From QOTHD")
         ' Flags are set before the detail window is shown.
         DatabaseModule.IsDataLoaded = False
         AppFlags.IsNewRecord = True

@@ -9,18 +9,23 @@ Partial Public Class frmQuotationMain
     Private Const gBranchIDAll As Long = -1
 
     ''' <summary>
-    ''' The item-wise list, with the title, rate, amount and grand total columns that its group
-    ''' summaries read; AllBranch and pBranchID choose the branches as in BuildQuotationTable.
-    ''' The quotation lines' own table is named only by hidden strings, so each quotation of
-    ''' QOTHD gives one row: its customer as the title, its tax as the rate, its total after
-    ''' discount as the amount and its net total as the grand total.
+    ''' The item-wise list: the saved lines of the quotations that BuildQuotationTable lists
+    ''' (AllBranch and pBranchID choose the branches there), with the title, rate, amount and grand
+    ''' total columns that its group summaries read: a line's item, unit price, total before VAT and
+    ''' total with VAT. The quotation lines' own table is named only by hidden strings, so they are
+    ''' read from QuotationDetail, named after the quotation window's line grid (grdQuotationDetail)
+    ''' and its columns; the list is empty while no lines are saved.
     ''' </summary>
     Private Function BuildItemTable(Optional AllBranch As Boolean = False, Optional pBranchID As Long = 0) As DataTable
-        Dim table As DataTable = BuildQuotationTable(AllBranch, pBranchID)
-        table.Columns.Add(eProduct.prneprTitle.ToString(), GetType(String), "HRECN")
-        table.Columns.Add(eProduct.prneprRate.ToString(), GetType(Double), "HTAXV")
-        table.Columns.Add(eProduct.prnefnTotalAmount.ToString(), GetType(Double), "HTotalAfterDis")
-        table.Columns.Add(eProduct.prneprGrandTotal.ToString(), GetType(Double), "HTotalNet")
+        Dim quotations As New HashSet(Of Long)(BuildQuotationTable(AllBranch, pBranchID).AsEnumerable().Select(Function(row) CLng(row("ID"))))
+        Dim table As New DataTable
+        Using adapter As New OleDb.OleDbDataAdapter("Select QuotationID, sDes As prneprTitle, curPrice As prneprRate, TotalWOVAT As prnefnTotalAmount, curTotal As prneprGrandTotal From QuotationDetail", DatabaseModule.Connection)
+            adapter.Fill(table)
+        End Using
+        For Each line As DataRow In table.Select()
+            If Not quotations.Contains(CLng(line("QuotationID"))) Then line.Delete()
+        Next
+        table.AcceptChanges()
         Return table
     End Function
 

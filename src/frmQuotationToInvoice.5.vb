@@ -21,11 +21,11 @@ Partial Public Class frmQuotationToInvoice
         If _Response = vbYes Then
             ' The grid is checked again after the modal prompt, before any flags change.
             If TryCast(gridMaterielInfo.MainView, GridView).RowCount = 0 Then Exit Sub
-            ' These flags are reset before the detail form is opened, so it never sees the
-            ' previous state.
+            ' These flags are set before the detail form is opened; IsExported makes it read the
+            ' chosen quotation from this list.
             DatabaseModule.IsDataLoaded = False
             DatabaseModule.IsUpdating = False
-            DatabaseModule.IsExported = False
+            DatabaseModule.IsExported = True
             OpenInvoiceDetail()
             ' This form closes only after the detail form has been opened or found.
             Me.Close()

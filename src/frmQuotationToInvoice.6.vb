@@ -57,7 +57,7 @@ Partial Public Class frmQuotationToInvoice
                 End If
                 DatabaseModule.IsDataLoaded = True
                 DatabaseModule.IsUpdating = False
-                DatabaseModule.IsExported = False
+                DatabaseModule.IsExported = True
                 Call OpenInvoiceDetail()
                 Me.Close()
             End If

@@ -23,6 +23,10 @@ CREATE TABLE Received (ReceivedID INTEGER PRIMARY KEY, ReceivedNo VARCHAR(50), L
 -- frmQuotationMain's list and count.
 CREATE TABLE QOTHD (ID INTEGER PRIMARY KEY, HNMBR VARCHAR(50), HRECN VARCHAR(255), HCANO VARCHAR(255), HTotalAfterDis DOUBLE, HTAXV DOUBLE, HTotalNet DOUBLE, HOPDT DATETIME, HBRAC INTEGER);
 
+-- frmQuotationMain's item-wise list: the quotation lines, named after the quotation window's line
+-- grid (grdQuotationDetail) and its columns, with the quotation (QOTHD.ID) they belong to.
+CREATE TABLE QuotationDetail (QuotationID INTEGER, sDes VARCHAR(255), curPrice DOUBLE, TotalWOVAT DOUBLE, curTotal DOUBLE);
+
 -- frmQuotationDetail's quotation summary, requisition lookup, price lists and billing names.
 CREATE TABLE Quotation (ID INTEGER PRIMARY KEY, ReqID INTEGER, ExpectedDeliveryDate DATETIME);
 CREATE TABLE Requisition (ID INTEGER PRIMARY KEY, ReqNo INTEGER);
@@ -47,10 +51,17 @@ CREATE TABLE tbItemxClient (ITCL_ITMID INTEGER, ITCL_CLTID INTEGER, ITCL_Default
 CREATE TABLE InvBill (Id INTEGER PRIMARY KEY, Num INTEGER, NumberBill VARCHAR(50), BillDate DATETIME, AmountTotal DOUBLE, [Currency] VARCHAR(10));
 CREATE TABLE InvBillDetail (Id INTEGER PRIMARY KEY, NumberBill VARCHAR(50), itemcd VARCHAR(50), description VARCHAR(255), billdate DATETIME, duedate DATETIME, paiddate DATETIME, ispaid BIT, billamt DOUBLE, paidamt DOUBLE, balamt DOUBLE, selected BIT);
 
+-- frmInvBillMain's date search: the bill lines (its key column and the list's item line columns).
+CREATE TABLE gdn_invoice_dtl (fk_gdn_invoice_mst_id INTEGER, ItmName VARCHAR(255), NoOfItm1 DOUBLE, NoOfItm2 DOUBLE, LineVal DOUBLE, VatPercent DOUBLE, LineDsc DOUBLE, PriceNoVat DOUBLE, TotNoVat DOUBLE, PriceVat DOUBLE, TotalNoVAT DOUBLE, [Currency] VARCHAR(10), APUSVal DOUBLE, ItemCode VARCHAR(50), ItmClass VARCHAR(50), VatExVal DOUBLE, VatExNum VARCHAR(50), Stamp DOUBLE, StampCode VARCHAR(50), StampPerc DOUBLE, StampAmount DOUBLE, RecItem01 VARCHAR(50), GroupCode VARCHAR(50), CustomItem VARCHAR(255), ItemBarCode VARCHAR(50));
+
 -- frmInvoiceDetail's save: the invoice header and its lines, named after the window's own boxes
 -- and grid columns (the program's own invoice table names are hidden).
 CREATE TABLE Invoice (InvoiceID INTEGER PRIMARY KEY, InvoiceNo VARCHAR(50), InvoiceDate DATETIME, CustomerName VARCHAR(255), Address VARCHAR(255), NetTotal DOUBLE, Discount DOUBLE, VatRate DOUBLE, Vat DOUBLE, RoundOff DOUBLE, GrandTotal DOUBLE, Remarks VARCHAR(255), BatchType INTEGER, ParentID INTEGER);
 CREATE TABLE InvoiceDetail (InvoiceID INTEGER, SrNo INTEGER, ProductName VARCHAR(255), Description VARCHAR(255), Narration VARCHAR(255), MRP DOUBLE, Price DOUBLE, TaxCode VARCHAR(50), Qty DOUBLE, Pcs DOUBLE, DiscPer DOUBLE, TaxVal DOUBLE, TaxAmt DOUBLE, Amount DOUBLE, hsn VARCHAR(50), IsFreeItem BIT);
+
+-- frmInvoiceMain's list: the two invoice views of the batch, by the columns its filter names.
+CREATE TABLE vInvoiceList (batchtype INTEGER, parentid INTEGER);
+CREATE TABLE vInvoiceListByBatch (batchtype INTEGER, parentid INTEGER);
 
 -- frmInvoiceData's invoice list (its plain SQL's invoices, partners, currencies and document types).
 CREATE TABLE TBLINVOICES (ID INTEGER PRIMARY KEY, Barcode VARCHAR(50), PaymentTermDays INTEGER, InvoiceNumber VARCHAR(50), ClientName VARCHAR(255), VoidReference VARCHAR(50), InvoiceDate DATETIME, DueDate DATETIME, InvoiceTotal DOUBLE, CurrentSums DOUBLE, BusinessPartnerID INTEGER, FiscalPeriodID INTEGER, IsClosed BIT, IsVoid BIT, CurrencyID INTEGER, DocumentTypeID INTEGER, DocTypeID VARCHAR(50));

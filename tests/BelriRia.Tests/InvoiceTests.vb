@@ -10,7 +10,7 @@ Imports Support
 Public Class InvoiceTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _messages As New MessageBoxAnswers()
     ' The window's Load reads the tax codes with SQL that names no table and fails; a message
     ' loop's handler reports it and the window stays open, as it does for the user.
@@ -155,19 +155,15 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesTheHeaderAndLinesAndASecondSaveRewritesThem()
+    Public Sub SaveWritesTheHeaderAndTheLinesAsWorkedOutAndASecondSaveRewritesThem()
         Dim db As New clsDataBase()
-        For Each table As String In {"CREATE TABLE Invoice (InvoiceID INTEGER PRIMARY KEY, InvoiceNo TEXT, InvoiceDate DATETIME, CustomerName TEXT, Address TEXT, NetTotal DOUBLE, Discount DOUBLE, VatRate DOUBLE, Vat DOUBLE, RoundOff DOUBLE, GrandTotal DOUBLE, Remarks TEXT, BatchType INTEGER, ParentID INTEGER)",
-                                     "CREATE TABLE InvoiceDetail (InvoiceID INTEGER, SrNo INTEGER, ProductName TEXT, Description TEXT, Narration TEXT, MRP DOUBLE, Price DOUBLE, TaxCode TEXT, Qty DOUBLE, Pcs DOUBLE, DiscPer DOUBLE, TaxVal DOUBLE, TaxAmt DOUBLE, Amount DOUBLE, hsn TEXT, IsFreeItem BIT)"}
-            db.DoSQL(table)
-        Next
-        ' The saved message that follows the save, answered as the user would.
-        ReportContext.ActiveDocument.ConfirmPrompt = New Form()
         _invoice._invoiceIdTextBox.Text = "2601"
         _invoice._customerNameTextBox.Text = "O'Neil"
-        _invoice._grandTotalTextBox.Text = "12.5"
-        AddLine("ProductName", "Pen", "Price", "2")
-        AddLine("ProductName", "Ink", "Price", "1")
+        ' Quantity and price typed where the window works a line out.
+        For Each item As String() In {New String() {"Pen", "4", "2.5"}, New String() {"Ink", "2", "1.5"}}
+            EndEdit(AddLine("ProductName", item(0), "col_Qty", item(1), "col_UnitPrice", item(2), "col_BillAmount", item(1),
+                            "col_PrevAB", "0", "col_PrevRB", "0", "col_TaxPercent", "10"), "col_Qty")
+        Next
 
         Using answers As New ModalAnswers(False)
             _invoice._saveButton.PerformClick()
@@ -177,8 +173,8 @@ Public Class InvoiceTests
             Assert.Equal(2, answers.Shown.Count)
         End Using
 
-        Assert.Equal("1|2601|Neil|12.5", CStr(db.ExecuteScalarSQL("SELECT group_concat(InvoiceID || '|' || InvoiceNo || '|' || CustomerName || '|' || GrandTotal, ';') FROM Invoice")))
-        Assert.Equal("1|Ink|1.0", CStr(db.ExecuteScalarSQL("SELECT group_concat(InvoiceID || '|' || ProductName || '|' || Price, ';') FROM InvoiceDetail")))
+        Assert.Equal("1|2601|Neil|13.0", CStr(db.ExecuteScalarSQL("SELECT group_concat(InvoiceID || '|' || InvoiceNo || '|' || CustomerName || '|' || GrandTotal, ';') FROM Invoice")))
+        Assert.Equal("1|Ink|2.0|1.5|0.3|3.0", CStr(db.ExecuteScalarSQL("SELECT group_concat(InvoiceID || '|' || ProductName || '|' || Qty || '|' || Price || '|' || TaxAmt || '|' || Amount, ';') FROM InvoiceDetail")))
     End Sub
 
     <Fact>
@@ -312,10 +308,6 @@ Public Class InvoiceListTests
 
     <Fact>
     Public Sub RefreshReadsTheInvoiceViewsOfTheBatch()
-        Dim db As New clsDataBase()
-        For Each view As String In {"vInvoiceList", "vInvoiceListByBatch"}
-            db.DoSQL("CREATE TABLE " & view & " (id INTEGER, batchtype INTEGER, parentid INTEGER)")
-        Next
         Dim list As frmInvoiceMain = OpenInvoiceList()
 
         MainWindowSession.Click(list.btnRefresh)
@@ -323,6 +315,28 @@ Public Class InvoiceListTests
         ' The query runs and counts the batch's invoices: none here. (The column setup that
         ' follows reads hidden names.)
         Assert.Equal("0", list.lblRecordCount.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NewBetweenTwoSavesStartsASecondInvoice()
+        Dim db As New clsDataBase()
+        MainWindowSession.Click(OpenInvoiceList().btnClearForm)
+        Dim invoice As frmInvoiceDetail = OpenedWindows(Of frmInvoiceDetail)().Single()
+
+        ' The saved message that follows each save is closed as the user would.
+        Using New ModalAnswers(False)
+            For Each number As String In {"A-1", "A-2"}
+                invoice._invoiceIdTextBox.Text = number
+                Dim grid As DataGridView = invoice._dataGridView
+                grid.Rows(grid.Rows.Add()).Cells("Description").Value = "Line of " & number
+                invoice._saveButton.PerformClick()
+                invoice.btnNew.PerformClick()
+            Next
+        End Using
+
+        Assert.Equal("1|A-1|Line of A-1;2|A-2|Line of A-2", CStr(db.ExecuteScalarSQL("SELECT group_concat(Invoice.InvoiceID || '|' || InvoiceNo || '|' || Description, ';') FROM Invoice JOIN InvoiceDetail ON InvoiceDetail.InvoiceID = Invoice.InvoiceID")))
+        Assert.Equal("", invoice._invoiceIdTextBox.Text)
+        Assert.Empty(invoice._dataGridView.Rows)
     End Sub
 
     <Fact>
@@ -360,6 +374,17 @@ Public Class InvoiceListTests
     End Sub
 
     <Fact>
+    Public Sub TheBillLinesTableHoldsTheBillListsItemLineColumns()
+        Dim list As frmInvBillMain = OpenBillList()
+        Dim fields As String() = list.GridView1.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Select(Function(c) c.FieldName).ToArray()
+
+        ' A bill line under the key the date search counts by and the list's own column names, in
+        ' the table that the date search reads (its query text around the dates is hidden).
+        Dim db As New clsDataBase()
+        Assert.True(db.DoSQL("INSERT INTO " & RecordStore.Defaults.InvoiceTable & " (fk_gdn_invoice_mst_id, " & String.Join(", ", fields) & ") VALUES (1" & String.Concat(fields.Select(Function(f) ", NULL")) & ")"))
+    End Sub
+
+    <Fact>
     Public Sub BillListKeysOpenANewBillAndCloseTheList()
         Dim list As frmInvBillMain = OpenBillList()
 
@@ -377,7 +402,7 @@ End Class
 Public Class InvoiceBillTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = Path.GetTempFileName()
+    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
     Private ReadOnly _messages As New MessageBoxAnswers()
     ' The window's Load reads the bill list's focused row, which an unopened list lacks; a
     ' message loop's handler reports it and the window stays open.
@@ -447,14 +472,14 @@ Public Class InvoiceBillTests
 End Class
 
 ''' <summary>
-''' The main window shown as the program shows it, with a database file of the test's own
-''' (the main window's Load opens its own first); the windows' Load errors reported by the message
+''' The main window shown as the program shows it, with a copy of the program's database (the
+''' main window's Load opens its own first); the windows' Load errors reported by the message
 ''' loop's handler and their message boxes answered. Disposing closes every window.
 ''' </summary>
 Friend NotInheritable Class MainWindowSession
     Implements IDisposable
 
-    Friend ReadOnly Path As String = IO.Path.GetTempFileName()
+    Friend ReadOnly Path As String = WindowActions.DatabaseCopy()
     Friend ReadOnly Messages As New MessageBoxAnswers()
     Friend ReadOnly Main As frmMain
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
@@ -489,6 +514,8 @@ Friend NotInheritable Class MainWindowSession
             .frmInvBillDetail = Nothing
             .frmQuotationMain = Nothing
             .frmQuotationDetail = Nothing
+            .frmQuotationToInvoice = Nothing
+            .frmCashToInvoice = Nothing
         End With
         RemoveHandler Application.ThreadException, _onError
         Messages.Dispose()
@@ -506,6 +533,8 @@ Friend NotInheritable Class MessageBoxAnswers
 
     Private ReadOnly _timer As New Timer() With {.Interval = 50}
     Friend ReadOnly Shown As New List(Of String)
+    ''' <summary>Answers a Yes/No question with its Yes button (Mono's buttons carry no result).</summary>
+    Friend PressYes As Boolean
 
     Friend Sub New()
         AddHandler _timer.Tick, AddressOf Answer
@@ -515,7 +544,12 @@ Friend NotInheritable Class MessageBoxAnswers
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
             Shown.Add(box.Text)
-            box.DialogResult = If(box.Controls.OfType(Of Button)().Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, DialogResult.OK)
+            Dim yes As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) PressYes AndAlso b.Text.Replace("&", "") = "Yes")
+            If yes IsNot Nothing Then
+                yes.PerformClick()
+            Else
+                box.DialogResult = If(box.Controls.OfType(Of Button)().Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, DialogResult.OK)
+            End If
         Next
     End Sub
 

@@ -15,16 +15,19 @@ Public Class QuotationTests
     Public Sub New()
         ' An unregistered copy, as the program starts.
         AppFlags.IsQuietMode = True
-        _db.DoSQL("CREATE TABLE QOTHD (ID INTEGER PRIMARY KEY, HNMBR TEXT, HRECN TEXT, HCANO TEXT, HTotalAfterDis REAL, HTAXV REAL, HTotalNet REAL, HOPDT DATETIME, HBRAC INTEGER DEFAULT 0)")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _session.Dispose()
+        DatabaseModule.IsExported = False
+        DatabaseModule.IsFiltered = False
     End Sub
 
     Private Function OpenQuotationList(ByVal quotations As Integer) As frmQuotationMain
         For i As Integer = 1 To quotations
-            _db.DoSQL("INSERT INTO QOTHD (HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT) VALUES ('Q" & i & "', 'Customer " & i & "', 100, 10, 110, '2026-01-01')")
+            _db.DoSQL("INSERT INTO QOTHD (ID, HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT, HBRAC) VALUES (" & i & ", 'Q" & i & "', 'Customer " & i & "', 100, 10, 110, '2026-01-01', 0)")
+            ' Its line, which the item-wise list that the window opens with shows.
+            _db.DoSQL("INSERT INTO QuotationDetail (QuotationID, sDes, curPrice, TotalWOVAT, curTotal) VALUES (" & i & ", 'Item', 100, 100, 110)")
         Next
         Dim list As frmQuotationMain = Global.BelriRia.My.MyProject.Forms.frmQuotationMain
         list.MdiParent = _session.Main
@@ -67,16 +70,32 @@ Public Class QuotationTests
     End Sub
 
     <Fact>
-    Public Sub TheQuotationItemOpensTheListWithTheSavedQuotations()
-        _db.DoSQL("INSERT INTO QOTHD (HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT) VALUES ('Q1', 'Acme', 100, 10, 110, '2026-01-01')")
-        _db.DoSQL("INSERT INTO QOTHD (HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT, HBRAC) VALUES ('Q2', 'Other branch', 1, 1, 2, '2026-01-01', -1)")
+    Public Sub ANewQuotationTakesTheNumberAfterTheHighestSavedOne()
+        ' Quotation 2 was deleted.
+        For Each id As Integer In {1, 3, 4}
+            _db.DoSQL("INSERT INTO QOTHD (ID, HNMBR, HBRAC) VALUES (" & id & ", 'Q" & id & "', 0)")
+        Next
+        Dim list As frmQuotationMain = OpenQuotationList(0)
+
+        MainWindowSession.Click(list.ButtonItem1)
+
+        Assert.Equal(5L, RecordStore.Defaults.QuotationNo)
+    End Sub
+
+    <Fact>
+    Public Sub TheQuotationItemOpensTheItemWiseListOfTheSavedQuotationsLines()
+        _db.DoSQL("INSERT INTO QOTHD (ID, HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT, HBRAC) VALUES (1, 'Q1', 'Acme', 100, 10, 110, '2026-01-01', 0)")
+        _db.DoSQL("INSERT INTO QOTHD (ID, HNMBR, HRECN, HTotalAfterDis, HTAXV, HTotalNet, HOPDT, HBRAC) VALUES (2, 'Q2', 'Other branch', 1, 1, 2, '2026-01-01', -1)")
+        _db.DoSQL("INSERT INTO QuotationDetail (QuotationID, sDes, curPrice, TotalWOVAT, curTotal) VALUES (1, 'Pen', 2.5, 5, 5.5)")
+        _db.DoSQL("INSERT INTO QuotationDetail (QuotationID, sDes, curPrice, TotalWOVAT, curTotal) VALUES (2, 'Ink', 1, 1, 1.1)")
 
         MainWindowSession.Click(_session.Main.itemQuotation)
 
         Dim list As frmQuotationMain = Application.OpenForms.OfType(Of frmQuotationMain)().Single()
         Assert.Equal(1, list.QuotationGridView.RowCount)
-        Assert.Equal("Acme", list.QuotationGridView.GetRowCellValue(0, "prneprTitle"))
-        Assert.Equal(110.0, list.QuotationGridView.GetRowCellValue(0, "prneprGrandTotal"))
+        Assert.Equal("Pen", list.QuotationGridView.GetRowCellValue(0, "prneprTitle"))
+        Assert.Equal(2.5, list.QuotationGridView.GetRowCellValue(0, "prneprRate"))
+        Assert.Equal(5.5, list.QuotationGridView.GetRowCellValue(0, "prneprGrandTotal"))
         Assert.Empty(_session.Messages.Shown)
     End Sub
 
@@ -176,6 +195,77 @@ Public Class QuotationTests
             Assert.Equal(needed, dialog.chkAircraftOrder.Checked)
             Assert.Equal(needed, dialog.grpOrderInfo.Enabled)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the start page's conversion tile, which shows its dialog modally; once it is shown,
+    ''' lists the one bill given (the list's own query is a hidden string, so the test gives it the
+    ''' row it would read) and converts it. The question is answered Yes, the wait and message
+    ''' windows that the conversion shows before it opens the invoice window are closed. Gives the
+    ''' key (first column) of the dialog's focused row as it stood then, which the invoice window
+    ''' reads.
+    ''' </summary>
+    Private Function ConvertOnTheTile(Of T As Form)(ByVal tile As String, ByVal grid As Func(Of T, DevExpress.XtraGrid.GridControl), ByVal bill As DataTable, ByVal convert As Action(Of T)) As Object
+        Dim dialog As T = Nothing
+        Dim key As Object = Nothing
+        Dim act As New Timer() With {.Interval = 50}
+        AddHandler act.Tick, Sub()
+                                 act.Stop()
+                                 dialog = Application.OpenForms.OfType(Of T)().Single()
+                                 grid(dialog).DataSource = bill
+                                 convert(dialog)
+                             End Sub
+        Dim waits As New Timer() With {.Interval = 50}
+        AddHandler waits.Tick, Sub()
+                                   For Each wait As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is frmProgressUpdate OrElse TypeOf f Is frmMessage).ToArray()
+                                       Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid(dialog).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                       key = view.GetFocusedDataRow()(0)
+                                       wait.Close()
+                                   Next
+                               End Sub
+        _session.Messages.PressYes = True
+        WindowActions.Click(_session.Main.RibbonBar6, _session.Main.itemMetroUI)
+        act.Start()
+        waits.Start()
+        WindowActions.ClickTile(tile)
+        act.Dispose()
+        waits.Dispose()
+        Return key
+    End Function
+
+    ' The invoice window that a conversion opens reads the focused row's key from the dialog's
+    ' list when the conversion's flag is set, and then clears the flag. Its Load stops before
+    ' that, at its tax-code query (the first commit's SQL, which names no table), so the tests see
+    ' the flag still set.
+
+    <Fact>
+    Public Sub QuotationToInvoiceSetsWhatTheInvoiceWindowReadsForTheQuotation()
+        Dim quotations As New DataTable()
+        quotations.Columns.Add("ID", GetType(Integer))
+        quotations.Columns.Add("InvoiceNo", GetType(String))
+        quotations.Columns.Add("TotalValue", GetType(Double))
+        quotations.Rows.Add(7, "Q7", 110)
+
+        Dim key As Object = ConvertOnTheTile(Of frmQuotationToInvoice)("QUOTATION TO INVOICE", Function(d) d.gridMaterielInfo, quotations, Sub(d) MainWindowSession.KeyDown(d, Keys.F6))
+
+        Assert.Same(_session.Main, Application.OpenForms.OfType(Of frmInvoiceDetail)().Single().MdiParent)
+        Assert.True(DatabaseModule.IsExported)
+        Assert.Equal(7, key)
+    End Sub
+
+    <Fact>
+    Public Sub CashToInvoiceSetsWhatTheInvoiceWindowReadsForTheCashBill()
+        Dim bills As New DataTable()
+        bills.Columns.Add("ID", GetType(Integer))
+        bills.Columns.Add("Customer", GetType(String))
+        bills.Columns.Add("Total Amount", GetType(Double))
+        bills.Rows.Add(9, "Ann", 40)
+
+        Dim key As Object = ConvertOnTheTile(Of frmCashToInvoice)("CASH TO INVOICE", Function(d) d.Splits, bills, Sub(d) MainWindowSession.Click(d.btnSave))
+
+        Assert.Same(_session.Main, Application.OpenForms.OfType(Of frmInvoiceDetail)().Single().MdiParent)
+        Assert.True(DatabaseModule.IsFiltered)
+        Assert.Equal(9, key)
     End Sub
 
     <Fact>
