@@ -201,9 +201,9 @@ Public Class QuotationTests
     ''' Clicks the start page's conversion tile, which shows its dialog modally; once it is shown,
     ''' lists the one bill given (the list's own query is a hidden string, so the test gives it the
     ''' row it would read) and converts it. The question is answered Yes, the wait and message
-    ''' windows that the conversion shows before it opens the invoice window are closed. Gives the
-    ''' key (first column) of the dialog's focused row as it stood then, which the invoice window
-    ''' reads.
+    ''' windows that the conversion shows before it opens the invoice window are closed, and the
+    ''' invoice window opens inside the main window. Gives the key (first column) of the dialog's
+    ''' focused row as it stood then, which the invoice window reads.
     ''' </summary>
     Private Function ConvertOnTheTile(Of T As Form)(ByVal tile As String, ByVal grid As Func(Of T, DevExpress.XtraGrid.GridControl), ByVal bill As DataTable, ByVal convert As Action(Of T)) As Object
         Dim dialog As T = Nothing
@@ -230,7 +230,18 @@ Public Class QuotationTests
         WindowActions.ClickTile(tile)
         act.Dispose()
         waits.Dispose()
+        Assert.Same(_session.Main, Application.OpenForms.OfType(Of frmInvoiceDetail)().Single().MdiParent)
         Return key
+    End Function
+
+    ''' <summary>A list of one bill: the columns given, with the values given.</summary>
+    Private Shared Function OneBill(ByVal columns As String(), ByVal ParamArray values() As Object) As DataTable
+        Dim bill As New DataTable()
+        For i As Integer = 0 To columns.Length - 1
+            bill.Columns.Add(columns(i), values(i).GetType())
+        Next
+        bill.Rows.Add(values)
+        Return bill
     End Function
 
     ' The invoice window that a conversion opens reads the focused row's key from the dialog's
@@ -240,30 +251,16 @@ Public Class QuotationTests
 
     <Fact>
     Public Sub QuotationToInvoiceSetsWhatTheInvoiceWindowReadsForTheQuotation()
-        Dim quotations As New DataTable()
-        quotations.Columns.Add("ID", GetType(Integer))
-        quotations.Columns.Add("InvoiceNo", GetType(String))
-        quotations.Columns.Add("TotalValue", GetType(Double))
-        quotations.Rows.Add(7, "Q7", 110)
+        Dim key As Object = ConvertOnTheTile(Of frmQuotationToInvoice)("QUOTATION TO INVOICE", Function(d) d.gridMaterielInfo, OneBill({"ID", "InvoiceNo", "TotalValue"}, 7, "Q7", 110.0), Sub(d) MainWindowSession.KeyDown(d, Keys.F6))
 
-        Dim key As Object = ConvertOnTheTile(Of frmQuotationToInvoice)("QUOTATION TO INVOICE", Function(d) d.gridMaterielInfo, quotations, Sub(d) MainWindowSession.KeyDown(d, Keys.F6))
-
-        Assert.Same(_session.Main, Application.OpenForms.OfType(Of frmInvoiceDetail)().Single().MdiParent)
         Assert.True(DatabaseModule.IsExported)
         Assert.Equal(7, key)
     End Sub
 
     <Fact>
     Public Sub CashToInvoiceSetsWhatTheInvoiceWindowReadsForTheCashBill()
-        Dim bills As New DataTable()
-        bills.Columns.Add("ID", GetType(Integer))
-        bills.Columns.Add("Customer", GetType(String))
-        bills.Columns.Add("Total Amount", GetType(Double))
-        bills.Rows.Add(9, "Ann", 40)
+        Dim key As Object = ConvertOnTheTile(Of frmCashToInvoice)("CASH TO INVOICE", Function(d) d.Splits, OneBill({"ID", "Customer", "Total Amount"}, 9, "Ann", 40.0), Sub(d) MainWindowSession.Click(d.btnSave))
 
-        Dim key As Object = ConvertOnTheTile(Of frmCashToInvoice)("CASH TO INVOICE", Function(d) d.Splits, bills, Sub(d) MainWindowSession.Click(d.btnSave))
-
-        Assert.Same(_session.Main, Application.OpenForms.OfType(Of frmInvoiceDetail)().Single().MdiParent)
         Assert.True(DatabaseModule.IsFiltered)
         Assert.Equal(9, key)
     End Sub
