@@ -40,11 +40,4 @@ Public Class clsQuotationMaster
         Return "" & value
     End Function
 
-    ''' <summary>
-    ''' The insert command's argument list: the values in order, comma-separated.
-    ''' </summary>
-    Public Shared Function GetQuotationInsertParams(ByVal values() As String) As String
-        Return String.Join(",", values)
-    End Function
-
 End Class

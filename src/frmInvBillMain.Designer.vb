@@ -156,7 +156,7 @@ Partial Class frmInvBillMain
         Me.btnItemGroupDateInvoice.Cursor = System.Windows.Forms.Cursors.Hand
         Me.btnItemGroupDateInvoice.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnItemGroupDateInvoice.Name = "btnItemGroupDateInvoice"
-        Me.btnItemGroupDateInvoice.Text = ""
+        Me.btnItemGroupDateInvoice.Text = "btnItemGroupDateInvoice"
         '
         'btnNavigate
         '
@@ -232,7 +232,7 @@ Partial Class frmInvBillMain
         Me.btnGenerateRecFacture.Cursor = System.Windows.Forms.Cursors.Hand
         Me.btnGenerateRecFacture.ImagePosition = DevComponents.DotNetBar.eImagePosition.Top
         Me.btnGenerateRecFacture.Name = "btnGenerateRecFacture"
-        Me.btnGenerateRecFacture.Text = ""
+        Me.btnGenerateRecFacture.Text = "btnGenerateRecFacture"
         '
         'btnOther
         '
@@ -467,7 +467,7 @@ Partial Class frmInvBillMain
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(45, 21)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = ""
+        Me.Label1.Text = "Label1"
         '
         'dteFromDate
         '
@@ -484,7 +484,7 @@ Partial Class frmInvBillMain
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(26, 21)
         Me.Label3.TabIndex = 2
-        Me.Label3.Text = ""
+        Me.Label3.Text = "Label3"
         '
         'dteToDate
         '
@@ -500,7 +500,7 @@ Partial Class frmInvBillMain
         Me.btnSearchDate.Name = "btnSearchDate"
         Me.btnSearchDate.Size = New System.Drawing.Size(90, 32)
         Me.btnSearchDate.TabIndex = 4
-        Me.btnSearchDate.Text = ""
+        Me.btnSearchDate.Text = "btnSearchDate"
         Me.btnSearchDate.UseVisualStyleBackColor = True
         '
         'Label12
@@ -510,7 +510,7 @@ Partial Class frmInvBillMain
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(60, 21)
         Me.Label12.TabIndex = 5
-        Me.Label12.Text = ""
+        Me.Label12.Text = "Label12"
         '
         'txtSearch
         '

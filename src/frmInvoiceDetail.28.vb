@@ -178,10 +178,10 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     ''' <summary>
-    ''' The argument list of a settings procedure: the values in order, comma-separated.
+    ''' The values of a settings procedure, in order, as the procedure's parameters.
     ''' </summary>
-    Private Function GetParameters(ByVal ParamArray values() As Object) As String
-        Return String.Join(",", values)
+    Private Function GetParameters(ByVal ParamArray values() As Object) As Object()
+        Return values
     End Function
 
     ''' <summary>

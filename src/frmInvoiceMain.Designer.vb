@@ -199,39 +199,39 @@ Partial Class frmInvoiceMain
         '
         Me.btnItemShowAll.BeginGroup = True
         Me.btnItemShowAll.Name = "btnItemShowAll"
-        Me.btnItemShowAll.Text = ""
+        Me.btnItemShowAll.Text = "btnItemShowAll"
         '
         'btnItemReportSale
         '
         Me.btnItemReportSale.Name = "btnItemReportSale"
-        Me.btnItemReportSale.Text = ""
+        Me.btnItemReportSale.Text = "btnItemReportSale"
         '
         'btnItemReportSaleTax
         '
         Me.btnItemReportSaleTax.Name = "btnItemReportSaleTax"
-        Me.btnItemReportSaleTax.Text = ""
+        Me.btnItemReportSaleTax.Text = "btnItemReportSaleTax"
         '
         'btnReportSaleDate
         '
         Me.btnReportSaleDate.Name = "btnReportSaleDate"
-        Me.btnReportSaleDate.Text = ""
+        Me.btnReportSaleDate.Text = "btnReportSaleDate"
         '
         'itemExport
         '
         Me.itemExport.AutoExpandOnClick = True
         Me.itemExport.Name = "itemExport"
         Me.itemExport.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemExportXLS, Me.itemExportHTML})
-        Me.itemExport.Text = ""
+        Me.itemExport.Text = "itemExport"
         '
         'itemExportXLS
         '
         Me.itemExportXLS.Name = "itemExportXLS"
-        Me.itemExportXLS.Text = ""
+        Me.itemExportXLS.Text = "itemExportXLS"
         '
         'itemExportHTML
         '
         Me.itemExportHTML.Name = "itemExportHTML"
-        Me.itemExportHTML.Text = ""
+        Me.itemExportHTML.Text = "itemExportHTML"
         '
         'btnPreviousInv
         '

@@ -478,7 +478,7 @@ Partial Class frmQuotationMain
         Me.LayoutPanel.Controls.Add(Me.dtpDateEnd)
         Me.btnSearchDate = New System.Windows.Forms.Button()
         Me.btnSearchDate.Name = "btnSearchDate"
-        Me.btnSearchDate.Text = ""
+        Me.btnSearchDate.Text = "btnSearchDate"
         Me.LayoutPanel.Controls.Add(Me.btnSearchDate)
         Me.LayoutPanel.Controls.Add(Me.cmbCustomer)
         Me.LayoutPanel.Controls.Add(Me.firstOptionItem)
@@ -521,10 +521,10 @@ Partial Class frmQuotationMain
         Me.itemDelete.Name = "itemDelete"
         Me.itemExportXLS = New DevComponents.DotNetBar.ButtonItem()
         Me.itemExportXLS.Name = "itemExportXLS"
-        Me.itemExportXLS.Text = ""
+        Me.itemExportXLS.Text = "itemExportXLS"
         Me.btnItemGroupDateQuotation = New DevComponents.DotNetBar.ButtonItem()
         Me.btnItemGroupDateQuotation.Name = "btnItemGroupDateQuotation"
-        Me.btnItemGroupDateQuotation.Text = ""
+        Me.btnItemGroupDateQuotation.Text = "btnItemGroupDateQuotation"
         Me.MetroToolbar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.itemEdit, Me.itemDelete, Me.itemExportXLS, Me.btnItemGroupDateQuotation})
         ' The list's toolbar and count labels under the names that the delete and export code uses.
         Me.MainToolbar = Me.MetroToolbar1
