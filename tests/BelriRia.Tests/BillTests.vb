@@ -34,31 +34,26 @@ Public Class BillTests
     End Sub
 
     ''' <summary>
-    ''' Opens a bill from the list with the keypad's plus key, the list showing one bill line (its
-    ''' own query is a hidden string, so the test gives it the line it would read).
+    ''' Opens a bill from the list with the keypad's plus key. The list's own query is a hidden
+    ''' string, so the list stays empty, as it does in the running program.
     ''' </summary>
     Private Function OpenBillFromTheList() As frmInvBillDetail
         Dim list As frmInvBillMain = OpenBillList()
-        Dim lines As New DataTable()
-        lines.Columns.Add("ItmName", GetType(String))
-        lines.Rows.Add("7")
-        list.GridControl1.DataSource = lines
         RecordStore.Product.DefaultDueDays = 30
         MainWindowSession.KeyDown(list, Keys.Add)
         Return Application.OpenForms.OfType(Of frmInvBillDetail)().Single()
     End Function
 
     <Fact>
-    Public Sub ABillOpenedFromTheListStartsFromTheDefaultsAndLoadsTheListedBill()
-        _session.Messages.Shown.Clear()
-
+    Public Sub ABillOpenedFromTheListStartsFromTheDefaultsAndStopsAtTheListedBillThatTheEmptyListLacks()
         Dim bill As frmInvBillDetail = OpenBillFromTheList()
 
-        ' The screen is reset for the bill (SetPropertiesToUI), then the bill is read: its query is
-        ' a hidden string, so the read ends in its error message.
+        ' The screen is reset for the bill (SetPropertiesToUI); the load then reads the key of the
+        ' list's focused row, which the empty list lacks, and stops there, before it reads the bill
+        ' and hides the delete button.
         Assert.Equal(-1, bill.ddlInwardOutward.SelectedIndex)
         Assert.Equal(Today.AddDays(30), bill.dtpDueDate.Value)
-        Assert.NotEmpty(_session.Messages.Shown)
+        Assert.True(bill.BtnDelete.Visible)
     End Sub
 
     ''' <summary>

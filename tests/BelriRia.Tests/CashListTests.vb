@@ -75,13 +75,13 @@ Public Class CashListTests
 
     <Fact>
     Public Sub TheToolBarMovesThroughTheListAndCloses()
-        Dim list As frmCashMain = CashList()
-        Dim sales As New DataTable()
-        sales.Columns.Add("Id", GetType(Integer))
-        For i As Integer = 1 To 3
-            sales.Rows.Add(i)
+        _db.DoSQL("INSERT INTO REAL_View_Employees VALUES (7, 'Ann')")
+        For id As Integer = 1 To 3
+            _db.DoSQL("INSERT INTO REAL_SalesOrders (SALESORDER_OrderID, SALESORDER_OrderNumber, SALESORDER_CustomerName, SALESORDER_MadeByUserID, SALESORDER_OrderDate, SALESORDER_DeliveryDate, SALESORDER_DueDate, SALESORDER_PaidAmount, SALESORDER_NetAmount, SALESORDER_BaysID, SALESORDER_StoreID) VALUES (" & id & ", " & (100 + id) & ", 'Open', 7, '2020-01-02', '2020-01-03', '2020-01-04', 10, 50, 0, 'X')")
         Next
-        list.GrdData.DataSource = sales
+        Dim list As frmCashMain = CashList()
+        list.CHK_AllDate.Checked = True
+        WindowActions.Click(list.Mtb_Main, list.btnItemShowAll)
 
         WindowActions.Click(list.Mtb_Main, list.btnLast)
         Assert.Equal(2, list.GrdList.FocusedRowHandle)

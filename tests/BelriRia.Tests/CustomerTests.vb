@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
-Imports DevExpress.Data
 Imports Support
 
 ''' <summary>
@@ -40,17 +39,6 @@ Public Class CustomerTests
         Return window
     End Function
 
-    ''' <summary>
-    ''' The list as the window shows it once loaded; its own query is a hidden string.
-    ''' </summary>
-    Private Shared Function CustomerList() As DataTable
-        Dim list As New DataTable()
-        list.Columns.Add("CUFM_CODE")
-        list.Columns.Add("Name")
-        list.Rows.Add("C001", "Anan Trading") : list.Rows.Add("C002", "Boon Mart")
-        Return list
-    End Function
-
     <Fact>
     Public Sub ApplyAddsANewCustomerOnceAndTheNextApplyUpdatesThatRow()
         Dim window As frmCustomer = OpenedCustomerWindow(WindowActions.ShownMain(_path))
@@ -70,27 +58,25 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
-    Public Sub GroupFromTheListMenuCountsTheCustomersInTheFooterAndEachGroup()
+    Public Sub GroupFromTheListMenuShowsTheFooterAndStopsAtTheCodeColumnThatTheHiddenListLacks()
         Dim window As frmCustomer = OpenedCustomerWindow(WindowActions.ShownMain(_path))
-        ' Load sets the list's columns up under hidden names; the list here brings its own.
-        window.GridView1.Columns.Clear()
-        window.dgvData.DataSource = CustomerList()
+        ' The list's own query and its columns' names are hidden strings, so the seeded customers
+        ' are not listed and no column is named CUFM_CODE, the column that the group counts.
+        Assert.Equal(0, window.GridView1.RowCount)
 
-        window.mnuGroup.PerformClick()
+        Assert.IsType(Of NullReferenceException)(Record.Exception(Sub() window.mnuGroup.PerformClick()))
 
-        Assert.Equal(SummaryItemType.Count, window.GridView1.Columns("CUFM_CODE").SummaryItem.SummaryType)
-        Assert.Equal(1, window.GridView1.GroupSummary.Count)
+        Assert.True(window.GridView1.OptionsView.ShowFooter)
+        Assert.Equal(0, window.GridView1.GroupSummary.Count)
     End Sub
 
     <Fact>
-    Public Sub ExcelExportOfTheListAsksWhereToSaveIt()
+    Public Sub ExcelExportOfTheListThatTheHiddenQueryLeavesEmptyAsksNothing()
         Dim window As frmCustomer = OpenedCustomerWindow(WindowActions.ShownMain(_path))
-        window.dgvData.DataSource = CustomerList()
 
-        ' Mono shows the save-file dialog as its DialogForm.
         Using answers As New ModalAnswers(False)
             WindowActions.Click(window.MetroToolbar1, window.itemExportXLS)
-            Assert.Equal({"DialogForm"}, answers.Shown)
+            Assert.Empty(answers.Shown)
         End Using
     End Sub
 

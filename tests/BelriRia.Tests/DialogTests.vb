@@ -24,7 +24,6 @@ Public Class DialogTests
         DatabaseModule.IsInitialized = False
         DatabaseModule.IsReaderOpen = False
         DatabaseModule.Caption = Nothing
-        DatabaseModule.SqlText = Nothing
         RemoveHandler Application.ThreadException, _onError
         DatabaseModule.Connection.Close()
         File.Delete(_path)

@@ -340,19 +340,16 @@ Public Class InvoiceListTests
     End Sub
 
     <Fact>
-    Public Sub TheGroupItemsSumTheListsTotalsByGroup()
+    Public Sub TheGroupItemsStopAtTheTotalColumnsThatTheHiddenListLacksAndAddNoGroupSum()
         Dim list As frmInvoiceMain = OpenInvoiceList()
-        Dim rows As New DataTable()
-        For Each column As String In {"NETAMT", "TAXAMT", BaseProductsGridFieldNames.GroupEnabled, BaseProductsGridFieldNames.GroupProductProfit, BaseProductsGridFieldNames.GroupPriceWithVatBuy}
-            rows.Columns.Add(column, GetType(Double))
-        Next
-        list.DataGridsm.DataSource = rows
+        ' The list's own query and its columns' names are hidden strings, so it has no NETAMT or
+        ' group total column for the group items to sum.
+        Assert.IsType(Of NullReferenceException)(Record.Exception(Sub() MainWindowSession.Click(list.btnItemShowAll)).InnerException)
+        Assert.Empty(list.dgv.GroupSummary)
 
-        MainWindowSession.Click(list.btnItemShowAll)
-        Assert.Equal({"NETAMT", "TAXAMT"}, list.dgv.GroupSummary.Select(Function(item) item.FieldName))
-
-        MainWindowSession.Click(list.btnReportSaleDate)
-        Assert.Equal({BaseProductsGridFieldNames.GroupEnabled, BaseProductsGridFieldNames.GroupProductProfit, BaseProductsGridFieldNames.GroupPriceWithVatBuy}, list.dgv.GroupSummary.Select(Function(item) item.FieldName))
+        Assert.IsType(Of NullReferenceException)(Record.Exception(Sub() MainWindowSession.Click(list.btnReportSaleDate)).InnerException)
+        Assert.Empty(list.dgv.GroupSummary)
+        Assert.True(list.dgv.OptionsView.ShowGroupPanel)
     End Sub
 
     <Fact>

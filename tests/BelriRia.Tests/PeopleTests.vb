@@ -164,24 +164,19 @@ Public Class PeopleTests
     End Sub
 
     <Fact>
-    Public Sub DeleteRemovesTheFocusedEmployeeOnceConfirmed()
+    Public Sub DeleteWithTheEmployeeListThatItsHiddenQueryLeavesEmptyAsksNothingAndRemovesNoEmployee()
         _db.DoSQL("INSERT INTO Employees (EmployeeID, EmployeeFirstName) VALUES (4, 'Ann')")
         _db.DoSQL("INSERT INTO Employees (EmployeeID, EmployeeFirstName) VALUES (9, 'Bee')")
         Dim employees As frmEmployee = OpenedEmployeeWindow()
-        ' The list's own query is a hidden string; the list shows the two employees as it would.
-        Dim list As New DataTable()
-        list.Columns.Add("EmployeeID", GetType(Integer))
-        list.Rows.Add(4) : list.Rows.Add(9)
-        employees.gridEmployee.DataSource = list
-        employees.viewEmployee.FocusedRowHandle = 1
+        ' The list's own query is a hidden string, so no employee is listed to focus and delete.
+        Assert.Equal(0, employees.viewEmployee.RowCount)
 
-        ' The list's reload after the delete runs the list's hidden SQL and stops there.
-        Using New ModalAnswers() With {.PressYes = True}
-            Record.Exception(Sub() WindowActions.Click(employees.MetroToolbar, employees.btnDelete))
+        Using answers As New ModalAnswers() With {.PressYes = True}
+            WindowActions.Click(employees.MetroToolbar, employees.btnDelete)
+            Assert.Empty(answers.Shown)
         End Using
 
-        Assert.Equal(1L, _db.RecordCount("SELECT * FROM Employees WHERE EmployeeID = 4"))
-        Assert.Equal(0L, _db.RecordCount("SELECT * FROM Employees WHERE EmployeeID = 9"))
+        Assert.Equal(2L, _db.RecordCount("SELECT * FROM Employees"))
     End Sub
 
     <Fact>
@@ -212,25 +207,24 @@ Public Class PeopleTests
         End Using
     End Sub
 
-    Private Shared Function ShownSupplierList() As frmSupplier
-        Dim window As New frmSupplier()
-        window.Show()
-        Dim suppliers As New DataTable()
-        suppliers.Columns.Add("Code")
-        suppliers.Columns.Add("Name")
-        suppliers.Rows.Add("S01", "Anan") : suppliers.Rows.Add("S02", "Boon") : suppliers.Rows.Add("S03", "Chai")
-        window.dgvData.DataSource = suppliers
-        Return window
+    Private Function OpenedSupplierWindow() As frmSupplier
+        Const Columns As String = "INSERT INTO tblSupplier (SupplierID, SupplierName, Address, Address2, Address3, Phone, Fax, Contact, Mobile, Email) "
+        _db.DoSQL(Columns & "VALUES ('S01', 'Anan', '1 Road', 'Soi 2', 'Bangkok', '021', '022', 'Ann', '081', 'a@x.th')")
+        _db.DoSQL(Columns & "VALUES ('S02', 'Boon', '', '', '', '', '', '', '', '')")
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        WindowActions.Click(main.RibbonBar1, main.itemSupplier)
+        Return Application.OpenForms.OfType(Of frmSupplier)().Single()
     End Function
 
     <Fact>
     Public Sub PageKeysHomeAndEscapeWorkTheSupplierListWhileTheirButtonsAreOn()
-        Dim window As frmSupplier = ShownSupplierList()
+        Dim window As frmSupplier = OpenedSupplierWindow()
         Dim focusedAfter = Function(key As Keys)
                                WindowActions.KeyDown(window, key)
                                Return window.GridView1.FocusedRowHandle
                            End Function
 
+        ' The list ends in the empty row that the load adds after the suppliers.
         Assert.Equal(1, focusedAfter(Keys.PageDown))
         Assert.Equal(2, focusedAfter(Keys.PageDown))
         Assert.Equal(1, focusedAfter(Keys.PageUp))
@@ -244,7 +238,7 @@ Public Class PeopleTests
 
     <Fact>
     Public Sub EnterPicksTheFocusedSupplierForTheWindowThatAsked()
-        Dim window As frmSupplier = ShownSupplierList()
+        Dim window As frmSupplier = OpenedSupplierWindow()
         window.GridView1.FocusedRowHandle = 1
 
         WindowActions.KeyDown(window, Keys.Enter)
@@ -253,15 +247,6 @@ Public Class PeopleTests
         Assert.Equal(DialogResult.OK, window.DialogResult)
         Assert.True(window.IsDisposed)
     End Sub
-
-    Private Function OpenedSupplierWindow() As frmSupplier
-        Const Columns As String = "INSERT INTO tblSupplier (SupplierID, SupplierName, Address, Address2, Address3, Phone, Fax, Contact, Mobile, Email) "
-        _db.DoSQL(Columns & "VALUES ('S01', 'Anan', '1 Road', 'Soi 2', 'Bangkok', '021', '022', 'Ann', '081', 'a@x.th')")
-        _db.DoSQL(Columns & "VALUES ('S02', 'Boon', '', '', '', '', '', '', '', '')")
-        Dim main As frmMain = WindowActions.ShownMain(_path)
-        WindowActions.Click(main.RibbonBar1, main.itemSupplier)
-        Return Application.OpenForms.OfType(Of frmSupplier)().Single()
-    End Function
 
     <Fact>
     Public Sub EditPutsTheFocusedSupplierInTheUnlockedBoxesAndSaveUpdatesItsRow()
@@ -311,9 +296,8 @@ Public Class PeopleTests
     <InlineData("", "Anan")>
     <InlineData("S09", "  ")>
     Public Sub SaveSupplierRefusesAnEmptyCodeOrName(code As String, name As String)
-        Dim window As frmSupplier = ShownSupplierList()
-        ' Load locks the boxes and Save until a supplier is added or edited.
-        window.ItemSave.Enabled = True
+        Dim window As frmSupplier = OpenedSupplierWindow()
+        WindowActions.Click(window.MetroToolbar1, window.itemAdd)
         window.txtSupplierID.Text = code
         window.txtSupplierName.Text = name
 

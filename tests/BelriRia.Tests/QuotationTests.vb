@@ -198,85 +198,61 @@ Public Class QuotationTests
     End Sub
 
     ''' <summary>
-    ''' Clicks the start page's conversion tile, which shows its dialog modally; once it is shown,
-    ''' lists the one bill given (the list's own query is a hidden string, so the test gives it the
-    ''' row it would read) and converts it. The question is answered Yes, the wait and message
-    ''' windows that the conversion shows before it opens the invoice window are closed, and the
-    ''' invoice window opens inside the main window. Gives the key (first column) of the dialog's
-    ''' focused row as it stood then, which the invoice window reads.
+    ''' Clicks the start page's conversion tile, which shows its dialog modally. Once it is shown,
+    ''' takes the number of rows that its own list holds, empties the kept messages, converts and
+    ''' closes the dialog as the user would (a question is answered Yes). Gives that number back.
     ''' </summary>
-    Private Function ConvertOnTheTile(Of T As Form)(ByVal tile As String, ByVal grid As Func(Of T, DevExpress.XtraGrid.GridControl), ByVal bill As DataTable, ByVal convert As Action(Of T)) As Object
-        Dim dialog As T = Nothing
-        Dim key As Object = Nothing
-        Dim act As New Timer() With {.Interval = 50}
-        AddHandler act.Tick, Sub()
-                                 act.Stop()
-                                 dialog = Application.OpenForms.OfType(Of T)().Single()
-                                 grid(dialog).DataSource = bill
-                                 convert(dialog)
-                             End Sub
-        Dim waits As New Timer() With {.Interval = 50}
-        AddHandler waits.Tick, Sub()
-                                   For Each wait As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f Is frmProgressUpdate OrElse TypeOf f Is frmMessage).ToArray()
-                                       Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid(dialog).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                       key = view.GetFocusedDataRow()(0)
-                                       wait.Close()
-                                   Next
-                               End Sub
-        _session.Messages.PressYes = True
-        WindowActions.Click(_session.Main.RibbonBar6, _session.Main.itemMetroUI)
-        act.Start()
-        waits.Start()
-        WindowActions.ClickTile(tile)
-        act.Dispose()
-        waits.Dispose()
-        Assert.Same(_session.Main, Application.OpenForms.OfType(Of frmInvoiceDetail)().Single().MdiParent)
-        Return key
+    Private Function ConvertOnTheTile(Of T As Form)(ByVal tile As String, ByVal grid As Func(Of T, DevExpress.XtraGrid.GridControl), ByVal convert As Action(Of T), ByVal close As Action(Of T)) As Integer
+        Dim listed As Integer = -1
+        Using act As New Timer() With {.Interval = 50}
+            AddHandler act.Tick, Sub()
+                                     Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                     If dialog Is Nothing Then Return
+                                     act.Stop()
+                                     listed = CType(grid(dialog).MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount
+                                     _session.Messages.Shown.Clear()
+                                     convert(dialog)
+                                     close(dialog)
+                                 End Sub
+            _session.Messages.PressYes = True
+            WindowActions.Click(_session.Main.RibbonBar6, _session.Main.itemMetroUI)
+            act.Start()
+            WindowActions.ClickTile(tile)
+        End Using
+        Return listed
     End Function
 
-    ''' <summary>A list of one bill: the columns given, with the values given.</summary>
-    Private Shared Function OneBill(ByVal columns As String(), ByVal ParamArray values() As Object) As DataTable
-        Dim bill As New DataTable()
-        For i As Integer = 0 To columns.Length - 1
-            bill.Columns.Add(columns(i), values(i).GetType())
-        Next
-        bill.Rows.Add(values)
-        Return bill
-    End Function
-
-    ' The invoice window that a conversion opens reads the focused row's key from the dialog's
-    ' list when the conversion's flag is set, and then clears the flag. Its Load stops before
-    ' that, at its tax-code query (the first commit's SQL, which names no table), so the tests see
-    ' the flag still set.
+    ' The dialogs' lists come from queries whose texts or column names are hidden strings, so they
+    ' list nothing, even with a quotation in the tables that the quotation dialog's plain SQL
+    ' reads; a conversion then asks nothing and opens no invoice window.
 
     <Fact>
-    Public Sub QuotationToInvoiceSetsWhatTheInvoiceWindowReadsForTheQuotation()
-        Dim key As Object = ConvertOnTheTile(Of frmQuotationToInvoice)("QUOTATION TO INVOICE", Function(d) d.gridMaterielInfo, OneBill({"ID", "InvoiceNo", "TotalValue"}, 7, "Q7", 110.0), Sub(d) MainWindowSession.KeyDown(d, Keys.F6))
+    Public Sub QuotationToInvoiceListsNoQuotationAndItsF6ConvertsNothing()
+        _db.DoSQL("INSERT INTO Customers (CustomerId, CustomerName, CompanyName, Mobile) VALUES (1, 'Ann', 'Ann Co', '081')")
+        _db.DoSQL("INSERT INTO Transactions (TransactionId, TransactionDate, TransactionNo, CustomerId, TotalAmount, BillingAddress, ReceivableAmount, TransactionTypeId, IsQuotation) VALUES (7, '2026-01-02', 'Q7', 1, 110, '', 110, 3, 1)")
 
-        Assert.True(DatabaseModule.IsExported)
-        Assert.Equal(7, key)
-    End Sub
+        Dim listed As Integer = ConvertOnTheTile(Of frmQuotationToInvoice)("QUOTATION TO INVOICE", Function(d) d.gridMaterielInfo, Sub(d) MainWindowSession.KeyDown(d, Keys.F6), Sub(d) MainWindowSession.KeyDown(d, Keys.Escape))
 
-    <Fact>
-    Public Sub CashToInvoiceSetsWhatTheInvoiceWindowReadsForTheCashBill()
-        Dim key As Object = ConvertOnTheTile(Of frmCashToInvoice)("CASH TO INVOICE", Function(d) d.Splits, OneBill({"ID", "Customer", "Total Amount"}, 9, "Ann", 40.0), Sub(d) MainWindowSession.Click(d.btnSave))
-
-        Assert.True(DatabaseModule.IsFiltered)
-        Assert.Equal(9, key)
-    End Sub
-
-    <Fact>
-    Public Sub CashToInvoiceWithNoCashBillsAsksNothingAndExitCloses()
-        Dim dialog As New frmCashToInvoice()
-        dialog.Show()
-        _session.Messages.Shown.Clear()
-
-        ' With no cash bill listed, converting asks nothing and opens no invoice.
-        MainWindowSession.Click(dialog.btnSave)
+        Assert.Equal(0, listed)
         Assert.Empty(_session.Messages.Shown)
+        Assert.False(DatabaseModule.IsExported)
         Assert.Empty(Application.OpenForms.OfType(Of frmInvoiceDetail)())
+    End Sub
 
-        MainWindowSession.Click(dialog.btnExit)
+    <Fact>
+    Public Sub CashToInvoiceListsNoCashBillItsSaveConvertsNothingAndExitCloses()
+        Dim dialog As frmCashToInvoice = Nothing
+        Dim exitClick As Action(Of frmCashToInvoice) = Sub(d)
+                                                           dialog = d
+                                                           MainWindowSession.Click(d.btnExit)
+                                                       End Sub
+
+        Dim listed As Integer = ConvertOnTheTile(Of frmCashToInvoice)("CASH TO INVOICE", Function(d) d.Splits, Sub(d) MainWindowSession.Click(d.btnSave), exitClick)
+
+        Assert.Equal(0, listed)
+        Assert.Empty(_session.Messages.Shown)
+        Assert.False(DatabaseModule.IsFiltered)
+        Assert.Empty(Application.OpenForms.OfType(Of frmInvoiceDetail)())
         Assert.True(dialog.IsDisposed)
     End Sub
 End Class

@@ -102,56 +102,44 @@ Public Class ReceivedTests
         Assert.Equal(opens, EntryWindows().Any())
     End Sub
 
+    ''' <summary>
+    ''' The list as the menu opens it with one entry in the received table. The list's own query is
+    ''' a hidden string, so it lists no entry.
+    ''' </summary>
+    Private Function ReceivedListOverOneEntry() As frmReceivedMain
+        _db.DoSQL("INSERT INTO Received (ReceivedID, Locked) VALUES (7, 0)")
+        Dim list As frmReceivedMain = ReceivedList()
+        Assert.Equal(0, list.GridView.RowCount)
+        Return list
+    End Function
+
     Private Shared Function ListTable(ByVal list As frmReceivedMain) As DataGridView
-        Dim received As New DataTable()
-        received.Columns.Add("ReceivedID", GetType(Integer))
-        received.Columns.Add("ReceivedNo")
-        received.Columns.Add("CostPrice", GetType(Double))
-        received.Rows.Add(7, "R-007", 3.5)
-        list.FilterGridControl.DataSource = received
-        list.GridView.PopulateColumns()
         Return list.FilterGridControl.Controls.OfType(Of DataGridView)().Single()
     End Function
 
-    <Theory>
-    <InlineData(ControlChars.Cr, "ReceivedID", False)>
-    <InlineData(ControlChars.Cr, "ReceivedNo", False)>
-    <InlineData("t"c, "ReceivedID", True)>
-    <InlineData("t"c, "ReceivedNo", Nothing)>
-    Public Sub EnterOnAListedEntryOpensItToEditAndTheF5CodeOpensItToViewButNotInItsNumber(key As Char, column As String, viewOnly As Boolean?)
-        Dim list As frmReceivedMain = ReceivedList()
-        Dim table As DataGridView = ListTable(list)
-        table.CurrentCell = table(table.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is list.GridView.Columns(column)).Index, 0)
+    <Fact>
+    Public Sub EnterOnTheListThatItsHiddenQueryLeavesEmptyShowsTheErrorMessageAndOpensNoEntry()
+        Dim list As frmReceivedMain = ReceivedListOverOneEntry()
 
-        WindowActions.KeyPress(table, key)
+        Using answers As New ModalAnswers()
+            WindowActions.KeyPress(ListTable(list), ControlChars.Cr)
+            Assert.Single(answers.Shown)
+        End Using
 
-        Assert.Equal(viewOnly, EntryWindows().Select(Function(w) CType(w.ReadOnly, Boolean?)).SingleOrDefault())
+        Assert.Empty(EntryWindows())
     End Sub
 
     <Fact>
-    Public Sub AnEntryOpenedFromTheListCarriesItsNumber()
-        Dim list As frmReceivedMain = ReceivedList()
-        Dim table As DataGridView = ListTable(list)
-        table.CurrentCell = table(0, 0)
+    Public Sub DownInTheListThatItsHiddenQueryLeavesEmptyPutsTheEditAndDeleteButtonsOff()
+        Dim list As frmReceivedMain = ReceivedListOverOneEntry()
+        Assert.True(list.EditItem.Enabled AndAlso list.DeleteItem.Enabled)
 
-        WindowActions.KeyPress(table, ControlChars.Cr)
-
-        Assert.Equal("R-007", EntryWindows().Single().txtReceivedNo.Text)
-    End Sub
-
-    <Fact>
-    Public Sub UpAndDownInTheListPutTheEditAndDeleteButtonsOnForTheFocusedEntry()
-        Dim list As frmReceivedMain = ReceivedList()
-        Dim table As DataGridView = ListTable(list)
-        list.EditItem.Enabled = False
-        list.DeleteItem.Enabled = False
-
-        WindowActions.KeyDown(table, Keys.Left)
-        Assert.False(list.EditItem.Enabled)
-
-        WindowActions.KeyDown(table, Keys.Down)
+        WindowActions.KeyDown(ListTable(list), Keys.Left)
         Assert.True(list.EditItem.Enabled)
-        Assert.True(list.DeleteItem.Enabled)
+
+        WindowActions.KeyDown(ListTable(list), Keys.Down)
+        Assert.False(list.EditItem.Enabled)
+        Assert.False(list.DeleteItem.Enabled)
     End Sub
 
     <Theory>

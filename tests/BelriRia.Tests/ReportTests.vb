@@ -2,8 +2,8 @@ Imports System.IO
 Imports DataDynamics.ActiveReports.Export.Pdf
 
 ''' <summary>
-''' The A5 label report run over a small product table in the barcode window's grid, and its PDF
-''' export.
+''' The A5 label report run over the products typed into the barcode window's label list, and
+''' its PDF export.
 ''' </summary>
 Public Class ReportTests
     Implements IDisposable
@@ -18,16 +18,13 @@ Public Class ReportTests
 
     <Fact>
     Public Sub A5LabelsExportToPdfWithEachCopysValues()
-        Dim products As New DataTable()
-        products.Columns.Add("Code")
-        products.Columns.Add("Name")
-        products.Columns.Add("Price", GetType(Double))
-        products.Columns.Add("Qty", GetType(Integer))
-        products.Rows.Add("8850001", "Green Tea", 25.5, 2)
-        products.Rows.Add("8850002", "Jasmine Rice", 120.0, 1)
+        ' The label list is the grid that the user fills in, one product a row.
+        For Each name As String In {"Code", "Name", "Price", "Qty"}
+            _form.listBarcode.Columns.Add(name, name)
+        Next
         _form.listBarcode.AllowUserToAddRows = False
-        _form.listBarcode.BindingContext = New System.Windows.Forms.BindingContext()
-        _form.listBarcode.DataSource = products
+        _form.listBarcode.Rows.Add("8850001", "Green Tea", "25.5", "2")
+        _form.listBarcode.Rows.Add("8850002", "Jasmine Rice", "120", "1")
         _form.BeginA5ComboBox.Items.Add("1")
         _form.BeginA5ComboBox.SelectedIndex = 0
 

@@ -3,96 +3,47 @@ Imports System.Windows.Forms
 Imports Support
 
 ''' <summary>
-''' The item and party search (frmSearchData) as the bill and barcode windows show it when a typed
-''' code finds nothing: the name they show, the search type it takes from DatabaseModule.DataSource,
-''' and the pick it hands back in DatabaseModule.UserName. (Their own lookups run the code through
-''' SQL whose text is hidden, so they end before the search opens here; the tests show it through
-''' the same name and holder the callers use.)
+''' The item search (frmSearchData) as the bill window shows it when a typed code finds nothing:
+''' the bill window's lookup sets the search type (DatabaseModule.DataSource), shows the search and
+''' takes its pick from DatabaseModule.UserName. The key that starts the lookup and the lookup's
+''' SQL are hidden, so the job stops before the search opens; the test shows how far it gets.
 ''' </summary>
 Public Class SearchDialogTests
     Implements IDisposable
 
-    Private ReadOnly _path As String = WindowActions.DatabaseCopy()
-    Private ReadOnly _messages As New MessageBoxAnswers()
+    Private ReadOnly _session As New MainWindowSession()
 
     Public Sub New()
-        DatabaseModule.OpenConnection(_path)
+        ' An unregistered copy, as the program starts.
+        AppFlags.IsQuietMode = True
         DatabaseModule.UserName = ""
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        _session.Dispose()
         WindowActions.CloseAll()
-        _messages.Dispose()
-        DatabaseModule.Connection.Close()
-        File.Delete(_path)
-    End Sub
-
-    ''' <summary>
-    ''' Shows the search as the bill window's lookup does (its search type, then the name it shows),
-    ''' fills its list with the rows given once it is shown (the search's own queries are hidden),
-    ''' and lets the user act on it. Gives back the window it showed.
-    ''' </summary>
-    Private Function ShowSearch(ByVal searchType As String, ByVal rows As String(), ByVal act As Action(Of frmSearchData)) As frmSearchData
-        Dim search As frmSearchData = Global.BelriRia.My.MyProject.Forms.frmSearchData
-        AddHandler search.Shown, Sub()
-                                     Dim grid As DataGridView = search.dgvData
-                                     grid.DataSource = Nothing
-                                     For i As Integer = 0 To 3
-                                         grid.Columns.Add("c" & i, "c" & i)
-                                     Next
-                                     For Each code As String In rows
-                                         grid.Rows.Add(code, code, code, code)
-                                     Next
-                                     search.BeginInvoke(act, search)
-                                 End Sub
-        DatabaseModule.DataSource = searchType
-        ReportContext.ActiveDocument.Instance = Global.BelriRia.My.MyProject.Forms.frmSearchData
-        MeterHolder.Execute(ReportContext.ActiveDocument.Instance)
-        Return search
-    End Function
-
-    Private Shared Sub ClickRow(ByVal search As frmSearchData, ByVal row As Integer)
-        search.dgvData.CurrentCell = search.dgvData.Rows(row).Cells(0)
-        WindowActions.Raise(search.dgvData, "OnCellClick", New DataGridViewCellEventArgs(0, row))
     End Sub
 
     <Fact>
-    Public Sub PickedRowGoesBackToTheCallerAndTheWindowIsReleased()
-        Dim billSearch As String = StringTable2.GetString(35925)
+    Public Sub ACodeTypedIntoTheBillWindowStopsAtTheLookupsHiddenSqlBeforeTheSearchOpens()
+        MainWindowSession.Click(_session.Main.itemINV)
+        MainWindowSession.KeyDown(Application.OpenForms.OfType(Of frmInvBillMain)().Single(), Keys.Add)
+        Dim bill As frmInvBillDetail = Application.OpenForms.OfType(Of frmInvBillDetail)().Single()
+        bill.textBoxItmNumber.Text = "ITEM7"
 
-        Dim search As frmSearchData = ShowSearch(billSearch, {"ITEM7", "ITEM8"}, Sub(s) ClickRow(s, 1))
+        Using answers As New ModalAnswers(False)
+            ' Enter is not the key that the lookup waits for: that key's code is a hidden number (0).
+            WindowActions.KeyDown(bill.textBoxItmNumber, Keys.Enter)
+            WindowActions.KeyPress(bill.textBoxItmNumber, ControlChars.Cr)
+            Assert.Equal("ITEM7", bill.textBoxItmNumber.Text)
+            ' That key runs the code through the lookup's hidden SQL, which fails there.
+            Dim stopped As Exception = Record.Exception(Sub() WindowActions.KeyDown(bill.textBoxItmNumber, Keys.None))
+            Assert.IsAssignableFrom(Of Data.Common.DbException)(stopped.InnerException)
+            Assert.DoesNotContain(NameOf(frmSearchData), answers.Shown)
+        End Using
 
-        Assert.Equal("ITEM8", DatabaseModule.UserName)
-        Assert.Equal(billSearch, DatabaseModule.Caption)
-        ' The closed window drops the shared names, so the next lookup opens a fresh one whose
-        ' Load runs again.
-        Assert.Null(ReportContext.ActiveDocument.Instance)
-        Assert.NotSame(search, Global.BelriRia.My.MyProject.Forms.frmSearchData)
-    End Sub
-
-    <Fact>
-    Public Sub EnterPicksTheCurrentRowAndF8ClosesWithoutAPick()
-        Dim billSearch As String = StringTable2.GetString(35925)
-
-        ShowSearch(billSearch, {"ITEM7", "ITEM8"}, Sub(s)
-                                                       s.dgvData.CurrentCell = s.dgvData.Rows(1).Cells(2)
-                                                       WindowActions.KeyDown(s.dgvData, Keys.Enter)
-                                                   End Sub)
-        Assert.Equal("ITEM8", DatabaseModule.UserName)
-
-        DatabaseModule.UserName = ""
-        Dim search As frmSearchData = ShowSearch(billSearch, {"ITEM7"}, Sub(s) WindowActions.KeyDown(s, Keys.F8))
+        Assert.Empty(Application.OpenForms.OfType(Of frmSearchData)())
         Assert.Equal("", DatabaseModule.UserName)
-        Assert.False(search.Visible)
-    End Sub
-
-    <Fact>
-    Public Sub SearchTypeThatNoCaseNamesClosesOnAClickWithNothingPicked()
-        Dim search As frmSearchData = ShowSearch("Unknown kind", {"ITEM7"}, Sub(s) ClickRow(s, 0))
-
-        Assert.Equal("Unknown kind", DatabaseModule.Caption)
-        Assert.Equal("", DatabaseModule.UserName)
-        Assert.False(search.Visible)
     End Sub
 End Class
 

@@ -35,14 +35,6 @@ Public Class StockTests
         Return stock
     End Function
 
-    ''' <summary>A listed stock entry, as the grid shows the stock table's rows.</summary>
-    Private Shared Sub ListOneEntry(ByVal stock As frmStockMain)
-        Dim table As New DataTable()
-        table.Columns.Add("StockID", GetType(Integer))
-        table.Rows.Add(4)
-        stock.gc_main.DataSource = table
-    End Sub
-
     Private Shared Function ToolbarItem(ByVal stock As frmStockMain, ByVal text As String) As ToolStripItem
         Dim strip As ToolStrip = stock.metroToolbar1.Controls.OfType(Of ToolStrip)().Single()
         Dim items = strip.Items.Cast(Of ToolStripItem)().Concat(strip.Items.OfType(Of ToolStripDropDownItem)().SelectMany(Function(d) d.DropDownItems.Cast(Of ToolStripItem)()))
@@ -67,16 +59,17 @@ Public Class StockTests
     End Sub
 
     <Fact>
-    Public Sub AnUnregisteredCopyOnlyTellsWhyItDeletesNothing()
+    Public Sub DeleteWithTheStockListThatItsHiddenQueryLeavesEmptyTellsNothingAndDeletesNothing()
         AppFlags.IsQuietMode = True
         Dim stock As frmStockMain = StockWindow()
-        ListOneEntry(stock)
+        ' The list's own query is a hidden string, so no stock entry is listed to delete; even an
+        ' unregistered copy's notice waits for a listed entry.
+        Assert.Equal(0, stock.gv_main.RowCount)
 
         Using answers As New ModalAnswers()
             ToolbarItem(stock, stock.bni_Delete.Text).PerformClick()
-            Assert.Single(answers.Shown)
+            Assert.Empty(answers.Shown)
         End Using
-        Assert.Equal(1, stock.gv_main.RowCount)
     End Sub
 
     <Fact>
@@ -92,13 +85,12 @@ Public Class StockTests
     End Sub
 
     <Fact>
-    Public Sub ExportAsksWhereToSaveTheListedStock()
+    Public Sub ExportOfTheStockListThatItsHiddenQueryLeavesEmptyAsksNothing()
         Dim stock As frmStockMain = StockWindow()
-        ListOneEntry(stock)
 
         Using answers As New ModalAnswers(pressOK:=False)
             ToolbarItem(stock, stock.bni_Export.Text).PerformClick()
-            Assert.Single(answers.Shown)
+            Assert.Empty(answers.Shown)
         End Using
     End Sub
 End Class
