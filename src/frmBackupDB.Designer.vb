@@ -63,7 +63,7 @@ Partial Class frmBackupDB
         Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.CloseButton.Font = New System.Drawing.Font("Arabic Transparent", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.CloseButton.Location = New System.Drawing.Point(189, 189)
+        Me.CloseButton.Location = New System.Drawing.Point(189, 264)
         Me.CloseButton.Name = "btnClose"
         Me.CloseButton.Size = New System.Drawing.Size(98, 26)
         Me.CloseButton.TabIndex = 4
@@ -79,7 +79,7 @@ Partial Class frmBackupDB
         Me.BackupButton.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BackupButton.Font = New System.Drawing.Font("Arabic Transparent", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.BackupButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.BackupButton.Location = New System.Drawing.Point(29, 189)
+        Me.BackupButton.Location = New System.Drawing.Point(29, 264)
         Me.BackupButton.Name = "btnBackup"
         Me.BackupButton.Size = New System.Drawing.Size(108, 26)
         Me.BackupButton.TabIndex = 3
@@ -208,7 +208,7 @@ Partial Class frmBackupDB
         Me.ContentPanel.Controls.Add(Me.SourceGroupBox)
         Me.ContentPanel.Location = New System.Drawing.Point(0, 0)
         Me.ContentPanel.Name = "Panel2"
-        Me.ContentPanel.Size = New System.Drawing.Size(305, 228)
+        Me.ContentPanel.Size = New System.Drawing.Size(305, 258)
         Me.ContentPanel.TabIndex = 3
         '
         'FooterPanel
@@ -312,12 +312,12 @@ Partial Class frmBackupDB
         Me.Appearance.Options.UseFont = True
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1141, 528)
-        Me.Controls.Add(Me.FooterPanel)
-        Me.Controls.Add(Me.ContentPanel)
+        Me.ClientSize = New System.Drawing.Size(305, 296)
         Me.Controls.Add(Me.pnlTop)
         Me.Controls.Add(Me.CloseButton)
         Me.Controls.Add(Me.BackupButton)
+        Me.Controls.Add(Me.ContentPanel)
+        Me.Controls.Add(Me.FooterPanel)
         Me.Font = New System.Drawing.Font("Arabic Transparent", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.KeyPreview = True
