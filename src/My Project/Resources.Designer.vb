@@ -83,7 +83,7 @@ Namespace My.Resources
         End Property
 
         '''<summary>
-        '''  Looks up a localized string similar to Please enter the password.
+        '''  Looks up a localized string similar to The password is not valid.
         '''</summary>
         Friend ReadOnly Property LoginPasswordNotValid() As String
             Get

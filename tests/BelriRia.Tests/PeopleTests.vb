@@ -70,7 +70,7 @@ Public Class PeopleTests
     <Theory>
     <InlineData("", "pw", "Ann Lee", "Please enter the login name.")>
     <InlineData("an", "pw", "Ann Lee", "The name is not valid.")>
-    <InlineData("ann", "", "Ann Lee", "Please enter the password.")>
+    <InlineData("ann", "", "Ann Lee", "The password is not valid.")>
     <InlineData("ann", "pw", "", "Please enter the user name.")>
     Public Sub SaveUserRefusesAMissingFieldOrAShortLogin(login As String, password As String, name As String, message As String)
         Assert.Equal({message}, SaveUser(login, password, name))
