@@ -10,7 +10,9 @@ Public Class StartTests
     <Fact>
     Public Sub LoadKeepsTheLicenceStateAndBuildsTheConnectionOnTheKeptPath()
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\BelriRia", False)
-        Using main As New BelriRia.frmMain()
+        ' Where the kept path names a file that an earlier test left, Load reads its settings and
+        ' answers their hidden query with a message box, which is closed as the user would.
+        Using main As New BelriRia.frmMain(), answers As New ModalAnswers()
             main.Show()
 
             Dim reg As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\BelriRia")
@@ -80,7 +82,7 @@ Public Class StartTests
             SettingsStore.Write("Margin", keys(i), CStr(saved(i)))
         Next
         Try
-            Using main As New BelriRia.frmMain()
+            Using main As New BelriRia.frmMain(), answers As New ModalAnswers()
                 main.Show()
                 Assert.Equal(saved, {AppFlags.VerticalOffset, AppFlags.TopOffset, AppFlags.HeightAdjustment, AppFlags.MarginLeft})
                 AppFlags.CloseCheck = True
