@@ -36,10 +36,7 @@ Public Class EmployeeFilterTests
     ''' period window it shows, and gives back what else was shown (message boxes are closed).
     ''' </summary>
     Private Function Filtered(ByVal answer As Action(Of frmCalendarEmployee)) As List(Of String)
-        Dim main As frmMain = WindowActions.ShownMain(_path)
-        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
-        WindowActions.ClickTile("EMPLOYEE")
-        Dim employees As frmEmployee = Application.OpenForms.OfType(Of frmEmployee)().Single()
+        Dim employees As frmEmployee = WindowActions.OpenedEmployeeWindow(_path)
         Dim others As New List(Of String)
         Using timer As New Timer() With {.Interval = 50}
             AddHandler timer.Tick,

@@ -131,11 +131,8 @@ Public Class PeopleTests
 
     <Fact>
     Public Sub TheEmployeeTileOpensTheEmployeeWindowInsideTheMainWindowAndItsCloseButtonClosesIt()
-        Dim main As frmMain = WindowActions.ShownMain(_path)
-        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
-        WindowActions.ClickTile("EMPLOYEE")
-        Dim employees As frmEmployee = Application.OpenForms.OfType(Of frmEmployee)().Single()
-        Assert.Same(main, employees.MdiParent)
+        Dim employees As frmEmployee = WindowActions.OpenedEmployeeWindow(_path)
+        Assert.Same(Global.BelriRia.My.MyProject.Forms.frmMain, employees.MdiParent)
         Assert.NotNull(employees.gridEmployee)
 
         WindowActions.Click(employees.MetroToolbar, employees.btnClose)
@@ -143,16 +140,9 @@ Public Class PeopleTests
         Assert.True(employees.IsDisposed)
     End Sub
 
-    Private Function OpenedEmployeeWindow() As frmEmployee
-        Dim main As frmMain = WindowActions.ShownMain(_path)
-        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
-        WindowActions.ClickTile("EMPLOYEE")
-        Return Application.OpenForms.OfType(Of frmEmployee)().Single()
-    End Function
-
     <Fact>
     Public Sub FilterAsksForThePeriodAndKeepsTheListWhenNoneIsChosen()
-        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        Dim employees As frmEmployee = WindowActions.OpenedEmployeeWindow(_path)
         Dim list As Object = employees.gridEmployee.DataSource
         DatabaseModule.IsInitialized = False
 
@@ -167,7 +157,7 @@ Public Class PeopleTests
     Public Sub DeleteWithTheEmployeeListThatItsHiddenQueryLeavesEmptyAsksNothingAndRemovesNoEmployee()
         _db.DoSQL("INSERT INTO Employees (EmployeeID, EmployeeFirstName) VALUES (4, 'Ann')")
         _db.DoSQL("INSERT INTO Employees (EmployeeID, EmployeeFirstName) VALUES (9, 'Bee')")
-        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        Dim employees As frmEmployee = WindowActions.OpenedEmployeeWindow(_path)
         ' The list's own query is a hidden string, so no employee is listed to focus and delete.
         Assert.Equal(0, employees.viewEmployee.RowCount)
 
@@ -181,7 +171,7 @@ Public Class PeopleTests
 
     <Fact>
     Public Sub TheNewKeyRunsNewWhileTheNewButtonIsOn()
-        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        Dim employees As frmEmployee = WindowActions.OpenedEmployeeWindow(_path)
         ' Every key code reads 0 from the hidden table, so the first branch, New, takes key 0.
         employees.txtEmployeeLastName.Text = "Lee"
         employees.btnAdd.Enabled = False
@@ -384,6 +374,14 @@ Friend Module WindowActions
         Dim copy As String = Path.GetTempFileName()
         File.Copy(shipped, copy, True)
         Return copy
+    End Function
+
+    ''' <summary>The employee window as the start window's EMPLOYEE tile opens it.</summary>
+    Friend Function OpenedEmployeeWindow(ByVal database As String) As frmEmployee
+        Dim main As frmMain = ShownMain(database)
+        Click(main.RibbonBar6, main.itemMetroUI)
+        ClickTile("EMPLOYEE")
+        Return Application.OpenForms.OfType(Of frmEmployee)().Single()
     End Function
 
     ''' <summary>A click on the item as the bar (ribbon bar, tool bar, tile panel) shows it.</summary>

@@ -31,16 +31,9 @@ Public Class SupportTests
         File.Delete(_path)
     End Sub
 
-    Private Function OpenedEmployeeWindow() As frmEmployee
-        Dim main As frmMain = WindowActions.ShownMain(_path)
-        WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
-        WindowActions.ClickTile("EMPLOYEE")
-        Return Application.OpenForms.OfType(Of frmEmployee)().Single()
-    End Function
-
     <Fact>
     Public Sub EmployeeAddFillsItsListsThroughTheHelperWhoseBlankQueryStopsIt()
-        Dim employees As frmEmployee = OpenedEmployeeWindow()
+        Dim employees As frmEmployee = WindowActions.OpenedEmployeeWindow(_path)
 
         Using answers As New ModalAnswers()
             WindowActions.Click(employees.MetroToolbar, employees.btnAdd)
