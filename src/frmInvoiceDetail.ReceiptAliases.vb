@@ -41,6 +41,20 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
+    ' The 5-layer receipt reads the invoice window as its print options window (ReportContext
+    ' PrintOptionsForm), late-bound: the paper size box, and the item grid whose lines it prints.
+    Public ReadOnly Property PaperSizeBox As System.Windows.Forms.ComboBox
+        Get
+            Return _paperSizeComboBox
+        End Get
+    End Property
+
+    Public ReadOnly Property RecordLimitBox As System.Windows.Forms.DataGridView
+        Get
+            Return _dataGridView
+        End Get
+    End Property
+
     Friend ReadOnly Property cboRateID As System.Windows.Forms.ComboBox
         Get
             Return _taxTypeComboBox
