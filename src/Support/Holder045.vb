@@ -1,11 +1,11 @@
 Namespace Global.Support
 Friend NotInheritable Class Holder045
     ''' <summary>
-    ''' The control's text; a string (a setting that a report reads in a control's place) is its
-    ''' own text.
+    ''' The control's text; a string (a setting that a report reads in a control's place, Nothing
+    ''' where nothing filled it) is its own text.
     ''' </summary>
     Friend Shared Function Invoke(ByVal control As Object) As String
-        If TypeOf control Is String Then Return CStr(control)
+        If control Is Nothing OrElse TypeOf control Is String Then Return CStr(control)
         Return CStr(control.Text)
     End Function
 
