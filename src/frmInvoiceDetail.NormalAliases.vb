@@ -421,6 +421,63 @@ Partial Public Class frmInvoiceDetail
             Return _postCodeTextBox
         End Get
     End Property
+
+    ' The invoice that the normal-2 receipt prints (ReportContext's Current, this window) under the
+    ' names its code reads it by: the tax rate, the seller (the company record) and the states of
+    ' the seller and the customer that decide its tax lines.
+    Public ReadOnly Property mTaxRate As Double
+        Get
+            Return Val(_vatRateTextBox.Text)
+        End Get
+    End Property
+
+    Public ReadOnly Property mSupplierName As String
+        Get
+            Return Support.RecordStore.Product.CompanyName
+        End Get
+    End Property
+
+    Public ReadOnly Property mSupplierAddress1 As String
+        Get
+            Return Support.RecordStore.Product.Address
+        End Get
+    End Property
+
+    Public ReadOnly Property mSupplierAddress2 As String
+        Get
+            Return Support.RecordStore.Product.AddressLine2
+        End Get
+    End Property
+
+    Public ReadOnly Property mSupplierCityState As String
+        Get
+            Return Support.RecordStore.Product.City
+        End Get
+    End Property
+
+    Public ReadOnly Property mSupplierZip As String
+        Get
+            Return Support.RecordStore.Product.PostalCode
+        End Get
+    End Property
+
+    Public ReadOnly Property mSupplierGSTNo As String
+        Get
+            Return Support.RecordStore.Product.TaxNumber
+        End Get
+    End Property
+
+    Public ReadOnly Property mSupplierBillingState As String
+        Get
+            Return Support.RecordStore.Product.Region
+        End Get
+    End Property
+
+    Public ReadOnly Property mCustomerBillingState As String
+        Get
+            Return _customerProvinceTextBox.Text
+        End Get
+    End Property
 End Class
 
 Namespace Global.Support

@@ -30,6 +30,16 @@ Namespace Global.Support
         End Structure
 
         Partial Public Structure ProductRecord
+            ''' <summary>
+            ''' What the normal-1 receipt prints one record for, read through the print settings
+            ''' (PrintInfo): the lines of the invoice printed, the invoice window's item grid.
+            ''' </summary>
+            Public ReadOnly Property Items As System.Windows.Forms.DataGridViewRowCollection
+                Get
+                    Return ReportContext.ActiveDocument.InvoiceDetail._dataGridView.Rows
+                End Get
+            End Property
+
             ' The company record's fields under the other names that those receipts read them by.
             Public ReadOnly Property Address1 As String
                 Get

@@ -71,8 +71,25 @@ Public Class ReceiptReportTests
         invoice.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' The normal receipts on A4 paper get past the names they read the invoice window and the
+    ''' settings by (the normal-1 one hands out a record for each line of the invoice) to the
+    ''' company's address, where an array sized from the hidden table stops them.
+    ''' </summary>
     <Theory>
-    <InlineData(0, 5, "HeaderTitle")>
+    <InlineData(0, "arReceiptNormal.PopulateReceiptFields")>
+    <InlineData(5, "arReceiptNormal1.Detail_Format")>
+    Public Sub TheNormalReceiptsGetPastTheirNamesToTheCompanyAddress(copies As Integer, stopsIn As String)
+        OpenInvoice()._dataGridView.Rows.Add()
+        Dim invoice As frmInvoiceDetail = Nothing
+        Dim stopped As Exception = PrintWith(0, copies, invoice)
+
+        Assert.IsType(Of IndexOutOfRangeException)(stopped)
+        Assert.Contains("at BelriRia." & stopsIn, stopped.StackTrace)
+        invoice.Dispose()
+    End Sub
+
+    <Theory>
     <InlineData(0, 6, "rsHeaderInvoice")>
     <InlineData(0, 7, "SelectedIndex")>
     <InlineData(1, 5, "rowReportTemplate")>
