@@ -79,6 +79,7 @@ Public Class ReceiptReportTests
     <Theory>
     <InlineData(0, "arReceiptNormal.PopulateReceiptFields")>
     <InlineData(5, "arReceiptNormal1.Detail_Format")>
+    <InlineData(7, "arReceiptNormal3.OnReportStart2")>
     Public Sub TheNormalReceiptsGetPastTheirNamesToTheCompanyAddress(copies As Integer, stopsIn As String)
         OpenInvoice()._dataGridView.Rows.Add()
         Dim invoice As frmInvoiceDetail = Nothing
