@@ -109,11 +109,17 @@ Namespace DataDynamics.ActiveReports.Document
             End Set
         End Property
 
+        ' The system's page settings give a paper source only for an installed printer; without
+        ' one the report keeps the source it was given (at first an unnamed, custom one).
+        Private _paperSource As New PaperSource()
+
         Public Property PaperSource As PaperSource
             Get
-                Return DefaultPageSettings.PaperSource
+                If PrinterSettings.IsValid Then Return DefaultPageSettings.PaperSource
+                Return _paperSource
             End Get
             Set(ByVal value As PaperSource)
+                _paperSource = value
                 DefaultPageSettings.PaperSource = value
             End Set
         End Property
