@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA4
 	''' </summary>
 	Private Shared _fetchKey As Int32
 
-	Private Sub HandleFetchData(sender As Object, eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs)
+	Private Sub HandleFetchData(sender As Object, eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
 		_invoiceNumber += 1
 
 		' The counter rises before the test, so exactly _pageCount records are fed; with
@@ -26,7 +26,7 @@ Partial Public Class arReceiptTaxA4
 			_fetchKey += 1
 		End If
 	End Sub
-	Private Sub ApplyPageSetup(sender As Object, e As System.EventArgs)
+	Private Sub ApplyPageSetup(sender As Object, e As System.EventArgs) Handles Me.ReportStart
 		With Me.PageSettings
 				.Margins.Top = CmToInch(1)
 				' Given directly in inches, not converted from centimetres like the other margins.
