@@ -18,13 +18,15 @@ Partial Public Class frmCashDetail
 
     ''' <summary>
     ''' Opens the slip window for this sale; the slip's PDF takes the sale's number as its name, and
-    ''' the cash receipts read the sale's lines and its number and date from this window.
+    ''' the cash receipts read the sale's lines and its number and date from this window, which is
+    ''' also the document they print (Current).
     ''' </summary>
     Private Sub PrintButton_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
         THU_TIEN_MATHANG_TAXINVOICEXML.ChungTus.Clear()
         THU_TIEN_MATHANG_TAXINVOICEXML.ChungTus.Add(New THU_TIEN_MATHANG_TAXINVOICEXML.ChungTu With {.shdon = CStr(_savedId)})
         ReportContext.ActiveDocument.ReceiptData = DetailGrid
         ReportContext.ActiveDocument.frmRecibo = Me
+        ReportContext.ActiveDocument.Current = Me
         PrintSlipFormHolder.PrintSlipForm = New frmPrintSlip()
         PrintSlipFormHolder.PrintSlipForm.Show()
     End Sub

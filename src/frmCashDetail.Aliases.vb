@@ -99,6 +99,29 @@ Partial Public Class frmCashDetail
         End Get
     End Property
 
+    ''' <summary>
+    ''' The sale's number, date and item lines under the names the A4 and 5x9 cash receipts read
+    ''' them by from the document printed (ReportContext Current); Public, as they reach them
+    ''' late-bound.
+    ''' </summary>
+    Public ReadOnly Property DocumentNumber As System.Windows.Forms.TextBox
+        Get
+            Return txtCashNumber
+        End Get
+    End Property
+
+    Public ReadOnly Property DocumentDate As System.Windows.Forms.DateTimePicker
+        Get
+            Return dtpCashDate
+        End Get
+    End Property
+
+    Public ReadOnly Property Rows As System.Windows.Forms.DataGridViewRowCollection
+        Get
+            Return DetailGrid.Rows
+        End Get
+    End Property
+
     Private Sub PopulateCashDetail()
         FillCashDetail()
     End Sub

@@ -12,7 +12,9 @@ Friend NotInheritable Class ReportContext
         ''' <summary>
         ''' The dialog window that a window opens next (Instance: the caller sets it just before it
         ''' shows it, for it names a different window at each caller) and the document that a report
-        ''' reads (Current): the invoice window sets itself before it prints a receipt.
+        ''' reads (Current): the invoice window sets itself before it prints a receipt, the cash sale
+        ''' window before it opens the slip window, whose cash receipts print the sale (the start page
+        ''' sets itself as it lays out its panels).
         ''' </summary>
         Friend Property Instance As Form
         Friend Property Current As Object

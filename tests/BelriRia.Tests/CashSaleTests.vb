@@ -85,13 +85,18 @@ Public Class CashSaleTests
         Dim slip As frmPrintSlip = PrintSlipFormHolder.PrintSlipForm
 
         ' The A4 receipt's page header stops at its first hidden font size, before the lines it
-        ' counts; the names it and the A5 receipt read are the sale's own lines, number and date.
+        ' counts; the names it and the A5 and 5x9 receipts read are the sale's own lines, number
+        ' and date, the sale being the document printed.
         Dim stopped As Exception = Record.Exception(Sub() slip.ReceiptButton.PerformClick())
 
         Assert.Contains("at BelriRia.arCashReceiptTaxA4.OnPageHeaderChanged", stopped.StackTrace)
         Assert.Same(cash.DetailGrid, ReportContext.ActiveDocument.ReceiptData)
         Assert.Same(cash.txtCashNumber, ReportContext.ActiveDocument.frmRecibo.txtNumero)
         Assert.Same(cash.dtpCashDate, ReportContext.ActiveDocument.frmRecibo.dtpFecha)
+        Assert.Same(cash, ReportContext.ActiveDocument.Current)
+        Assert.Same(cash.txtCashNumber, ReportContext.ActiveDocument.Current.DocumentNumber)
+        Assert.Same(cash.dtpCashDate, ReportContext.ActiveDocument.Current.DocumentDate)
+        Assert.Same(cash.DetailGrid.Rows, ReportContext.ActiveDocument.Current.Rows)
     End Sub
 
     <Theory>
