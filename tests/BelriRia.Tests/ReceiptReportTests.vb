@@ -111,6 +111,29 @@ Public Class ReceiptReportTests
         invoice.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' The tax receipts of the point-of-sale paper sizes read the settings record and the invoice
+    ''' window (the document printed) late-bound; each goes past those names to its first array
+    ''' that the hidden table sizes.
+    ''' </summary>
+    <Theory>
+    <InlineData(3, 7, GetType(arReceiptTaxA401))>
+    <InlineData(3, 9, GetType(arReceiptTaxA403))>
+    <InlineData(3, 10, GetType(arReceiptTaxA404))>
+    <InlineData(4, 1, GetType(arReceiptTaxA406))>
+    <InlineData(4, 5, GetType(arReceiptTaxA407))>
+    <InlineData(4, 6, GetType(arReceiptTaxA408))>
+    <InlineData(4, 7, GetType(arReceiptTaxA409))>
+    <InlineData(4, 8, GetType(arReceiptTaxA410))>
+    Public Sub TheTaxReceiptsGoPastTheNamesTheyReadToAHiddenArraySize(paperSize As Integer, copies As Integer, layout As Type)
+        Dim invoice As frmInvoiceDetail = Nothing
+        Dim stopped As Exception = PrintWith(paperSize, copies, invoice)
+
+        Assert.IsType(Of IndexOutOfRangeException)(stopped)
+        Assert.Contains(" at " & layout.FullName & ".", stopped.StackTrace.Split(ChrW(10)).First(Function(frame) frame.Contains(" at BelriRia.")))
+        invoice.Dispose()
+    End Sub
+
     <Theory>
     <InlineData("")>
     <InlineData("2501")>
