@@ -70,6 +70,7 @@ Partial Public Class frmManageDetail
     ''' </summary>
     Private Function ListColumns() As String()
         Dim schema As DataTable
+        If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         Using reader As OleDb.OleDbDataReader = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection).ExecuteReader()
             schema = reader.GetSchemaTable()
         End Using

@@ -165,4 +165,31 @@ Public Class DialogTests
         Assert.False(DatabaseModule.IsReaderOpen)
         Assert.Equal("Old", supplier.cmbState.Text)
     End Sub
+
+    ''' <summary>
+    ''' The customer group list that the customer window shows: its Save reads the list's columns
+    ''' from the query the list shows, on the shared connection that the main window's Load leaves
+    ''' closed. The caption matches none of the list's own (hidden) queries, so the list shows the
+    ''' query run before it, here the user window's name check, whose table takes the entry.
+    ''' </summary>
+    <Fact>
+    Public Sub TheCustomerGroupListsSaveAddsTheEntryToTheTableOfTheQueryItShows()
+        Dim db As New clsDataBase()
+        db.DoSQL("INSERT INTO tblUser (LoginName, UserName) VALUES ('ann', 'Ann Lee')")
+        PeopleTests.SaveUser("bea", "pw", "Ann Lee")
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+
+        Answer(Of frmManageDetail)(
+            Sub(window)
+                WindowActions.KeyDown(window, Keys.F3)
+                ' The entry box's state after Add comes from hidden numbers; the entry is typed as
+                ' an unlocked box would take it.
+                window.txtEntry.Text = "cy"
+                WindowActions.KeyDown(window, Keys.F4)
+                WindowActions.KeyDown(window, Keys.Escape)
+            End Sub,
+            Sub() WindowActions.Click(main.RibbonBar1, main.itemCustomer))
+
+        Assert.Equal(1L, db.RecordCount("SELECT * FROM tblUser WHERE LoginName = 'cy'"))
+    End Sub
 End Class

@@ -41,7 +41,7 @@ Public Class PeopleTests
         Return window
     End Function
 
-    Private Function SaveUser(ByVal login As String, ByVal password As String, ByVal name As String, Optional ByVal loginTag As String = Nothing) As List(Of String)
+    Friend Shared Function SaveUser(ByVal login As String, ByVal password As String, ByVal name As String, Optional ByVal loginTag As String = Nothing) As List(Of String)
         Dim window As frmUser = ShownUserWindow()
         window.txtUserName.Text = login
         window.txtUserName.Tag = loginTag
