@@ -65,7 +65,7 @@ Partial Public Class frmEmployee
     Private Sub OnBlankKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeEmail.KeyPress
     End Sub
 
-    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs) Handles gridEmployee.DoubleClick, btnExport.Click
+    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs) Handles gridEmployee.DoubleClick
         ' When the grid-view check matches the read value, nothing happens and the window stays
         ' open. Otherwise a value from the focused row is stored before closing, so code that
         ' reads DatabaseModule.UserName after the window shuts sees the chosen employee.
