@@ -80,7 +80,9 @@ Public Class PeopleTests
     <InlineData("o'neil", Nothing, "New Person", "The login name o'neil already exists.")>
     <InlineData("newone", Nothing, "Owen Neil", "This user name already exists.")>
     <InlineData("o'neil", "O'NEIL", "Owen Neil", "This user name already exists.")>
-    Public Sub SaveUserRefusesALoginOrNameAnotherUserHasUnlessItIsTheUsersOwnLogin(login As String, loginTag As String, name As String, message As String)
+    <InlineData("O'NEIL", Nothing, "New Person", "The login name O'NEIL already exists.")>
+    <InlineData("newone", Nothing, "OWEN NEIL", "This user name already exists.")>
+    Public Sub SaveUserRefusesALoginOrNameAnotherUserHasInAnyCaseUnlessItIsTheUsersOwnLogin(login As String, loginTag As String, name As String, message As String)
         _db.DoSQL("INSERT INTO tblUser (LoginName, UserName) VALUES ('o''neil', 'Owen Neil')")
 
         Assert.Equal({message}, SaveUser(login, "pw", name, loginTag))
