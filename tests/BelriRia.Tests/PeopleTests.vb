@@ -41,7 +41,7 @@ Public Class PeopleTests
         Return window
     End Function
 
-    Private Function SaveUser(ByVal login As String, ByVal password As String, ByVal name As String, Optional ByVal loginTag As String = Nothing) As List(Of String)
+    Friend Shared Function SaveUser(ByVal login As String, ByVal password As String, ByVal name As String, Optional ByVal loginTag As String = Nothing) As List(Of String)
         Dim window As frmUser = ShownUserWindow()
         window.txtUserName.Text = login
         window.txtUserName.Tag = loginTag
@@ -80,7 +80,9 @@ Public Class PeopleTests
     <InlineData("o'neil", Nothing, "New Person", "The login name o'neil already exists.")>
     <InlineData("newone", Nothing, "Owen Neil", "This user name already exists.")>
     <InlineData("o'neil", "O'NEIL", "Owen Neil", "This user name already exists.")>
-    Public Sub SaveUserRefusesALoginOrNameAnotherUserHasUnlessItIsTheUsersOwnLogin(login As String, loginTag As String, name As String, message As String)
+    <InlineData("O'NEIL", Nothing, "New Person", "The login name O'NEIL already exists.")>
+    <InlineData("newone", Nothing, "OWEN NEIL", "This user name already exists.")>
+    Public Sub SaveUserRefusesALoginOrNameAnotherUserHasInAnyCaseUnlessItIsTheUsersOwnLogin(login As String, loginTag As String, name As String, message As String)
         _db.DoSQL("INSERT INTO tblUser (LoginName, UserName) VALUES ('o''neil', 'Owen Neil')")
 
         Assert.Equal({message}, SaveUser(login, "pw", name, loginTag))
