@@ -978,6 +978,10 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
+    Public Function GetSessionId() As System.Windows.Forms.DataGridView
+        Return _dataGridView
+    End Function
+
     Public ReadOnly Property PaperSize As System.Windows.Forms.ComboBox
         Get
             Return _paperSizeComboBox

@@ -301,6 +301,12 @@ Namespace Global.Support
                 End Get
             End Property
 
+            Public ReadOnly Property NoOfLinesGrid As Integer
+                Get
+                    Return ReceiptRowsPerPage
+                End Get
+            End Property
+
             Public ReadOnly Property PaperType As Integer
                 Get
                     Return PrintSize
@@ -326,6 +332,12 @@ Namespace Global.Support
             End Property
 
             Public ReadOnly Property PaperSize As Integer
+                Get
+                    Return PrintSize
+                End Get
+            End Property
+
+            Public ReadOnly Property Paper As Integer
                 Get
                     Return PrintSize
                 End Get
@@ -387,7 +399,8 @@ Namespace Global.Support
                 End Get
             End Property
 
-            ' The receipt's title under the names the normal and A407 receipts print it by.
+            ' The receipt's title under the names the normal, A402, A407 and A410 receipts print it by
+            ' (the A402 and A410 ones where the A407 one prints ReceiptCaption).
             Public ReadOnly Property HeaderTitle As String
                 Get
                     Return ReceiptTitle
@@ -401,6 +414,18 @@ Namespace Global.Support
             End Property
 
             Public ReadOnly Property ReceiptCaption As String
+                Get
+                    Return ReceiptTitle
+                End Get
+            End Property
+
+            Public ReadOnly Property ValueText As String
+                Get
+                    Return ReceiptTitle
+                End Get
+            End Property
+
+            Public ReadOnly Property DisplayValue As String
                 Get
                     Return ReceiptTitle
                 End Get
@@ -493,9 +518,9 @@ Namespace Global.Support
                 End Get
             End Property
 
-            Public ReadOnly Property SingleLineAddress As String
+            Public ReadOnly Property SingleLineAddress As Boolean
                 Get
-                    Return Address
+                    Return UseLocalLabels
                 End Get
             End Property
 

@@ -77,6 +77,7 @@ Public Class ReceiptReportTests
     <InlineData(0, 7, "SelectedIndex")>
     <InlineData(1, 5, "rowReportTemplate")>
     <InlineData(1, 6, "ReportTypeName")>
+    <InlineData(1, 6, "ValueText")>
     <InlineData(1, 7, "SettingInvoice")>
     <InlineData(1, 10, "PaperKind")>
     <InlineData(1, 11, "ShowValue")>
@@ -87,6 +88,24 @@ Public Class ReceiptReportTests
         Dim stopped As Exception = PrintWith(paperSize, copies, invoice)
 
         Assert.DoesNotContain("'" & setting & "'", stopped.Message)
+        invoice.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The A405 receipt as Print runs it, and the A408 one, which no paper size of Print reaches, run
+    ''' as Print runs its siblings: each reads the company's address layout switch, its paper and its
+    ''' line limit, and goes on to the company's address, whose parts array has a hidden size.
+    ''' </summary>
+    <Fact>
+    Public Sub TheA405AndA408ReceiptsGoOnToTheCompanyAddress()
+        Dim invoice As frmInvoiceDetail = Nothing
+        ' The company's receipt note, which the A408 receipt prints, as an empty settings column gives it.
+        RecordStore.Product.ReceiptNote = ""
+        Dim a405 As Exception = PrintWith(1, 9, invoice)
+        Dim a408 As Exception = Record.Exception(Sub() Call New arReceiptA408().RptSet(invoice, "1"))
+
+        Assert.IsType(Of IndexOutOfRangeException)(a405)
+        Assert.IsType(Of IndexOutOfRangeException)(a408)
         invoice.Dispose()
     End Sub
 
