@@ -26,10 +26,11 @@ Partial Public Class frmInvBillDetail
     ''' <summary>
     ''' A double-click on the header of the first column the grid shows (column 0, the item code, is
     ''' hidden) opens the caption and font window on the grid's column 0 (language "0": the
-    ''' first-language view).
+    ''' first-language view). Mono's grid raises MouseDoubleClick there, not ColumnHeaderMouseDoubleClick.
     ''' </summary>
-    Private Sub EditDetailCaption(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ItemsGrid.ColumnHeaderMouseDoubleClick
-        If e.ColumnIndex <> ItemsGrid.Columns.Cast(Of DataGridViewColumn)().First(Function(column) column.Visible).Index Then Exit Sub
+    Private Sub EditDetailCaption(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ItemsGrid.MouseDoubleClick
+        Dim hit As DataGridView.HitTestInfo = ItemsGrid.HitTest(e.X, e.Y)
+        If hit.Type <> DataGridViewHitTestType.ColumnHeader OrElse hit.ColumnIndex <> ItemsGrid.Columns.Cast(Of DataGridViewColumn)().First(Function(column) column.Visible).Index Then Exit Sub
         DatabaseModule.Caption = "0"
         Dim detail As New frmDetail()
         detail.ShowDialog(Me)

@@ -57,9 +57,10 @@ Public Class BillTests
     End Sub
 
     ''' <summary>
-    ''' A double-click on the header of the bill grid's first shown column opens the caption window
-    ''' (frmDetail) on the grid's column 0 (the hidden item code); its Load shows that column's
-    ''' caption and its OK writes the typed caption back to the grid.
+    ''' A double-click on the header of the bill grid's first shown column (Mono raises the grid's
+    ''' MouseDoubleClick there) opens the caption window (frmDetail) on the grid's column 0 (the
+    ''' hidden item code); its Load shows that column's caption and its OK writes the typed caption
+    ''' back to the grid.
     ''' </summary>
     <Fact>
     Public Sub DoubleClickingTheFirstShownHeaderOpensTheCaptionWindowWhoseOKRenamesTheColumn()
@@ -77,7 +78,8 @@ Public Class BillTests
                                         detail.OkButton.PerformClick()
                                     End Sub
             typing.Start()
-            GetType(DataGridView).GetMethod("OnColumnHeaderMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bill.DetailGrid, New Object() {New DataGridViewCellMouseEventArgs(shown.Index, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+            Dim header As Drawing.Rectangle = bill.DetailGrid.GetCellDisplayRectangle(shown.Index, -1, False)
+            WindowActions.Raise(bill.DetailGrid, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, header.X + 5, header.Y + 5, 0))
         End Using
 
         Assert.Equal("itemcd", loaded)
