@@ -113,28 +113,30 @@ Public Class DialogTests
     End Sub
 
     ''' <summary>
-    ''' Clicks the start window's tile and closes the dialog it shows with its own close item; gives
-    ''' back the main window.
+    ''' Clicks the start window's tile and closes the dialog it shows as given; gives back the main
+    ''' window once the tile's ShowDialog has returned.
     ''' </summary>
-    Private Function MainAfterTheTilesDialog(Of T As Form)(ByVal tile As String, ByVal closeItem As Func(Of T, DevComponents.DotNetBar.BaseItem)) As frmMain
+    Private Function MainAfterTheTilesDialog(Of T As Form)(ByVal tile As String, ByVal close As Action(Of T)) As frmMain
         Dim main As frmMain = WindowActions.ShownMain(_path)
         WindowActions.Click(main.RibbonBar6, main.itemMetroUI)
-        Assert.NotNull(Answer(Of T)(Sub(dialog) MainWindowSession.Click(closeItem(dialog)), Sub() WindowActions.ClickTile(tile)))
+        Assert.NotNull(Answer(Of T)(close, Sub() WindowActions.ClickTile(tile)))
         Return main
     End Function
 
     ''' <summary>
     ''' The quotation and cash to invoice dialogs' close items give the main window back its clicks
-    ''' (under Mono a shown dialog that is only disposed leaves it disabled).
+    ''' (under Mono a shown dialog that is only disposed leaves it disabled). The cash dialog's exit
+    ''' is clicked on its tool bar, where a mouse click reaches it; the quotation dialog's designer
+    ''' hides its close item from its bar, so that item is clicked itself.
     ''' </summary>
     <Fact>
     Public Sub TheQuotationToInvoiceCloseHandsTheMainWindowBack()
-        Assert.True(MainAfterTheTilesDialog(Of frmQuotationToInvoice)("QUOTATION TO INVOICE", Function(dialog) dialog.btnClose).Enabled)
+        Assert.True(MainAfterTheTilesDialog(Of frmQuotationToInvoice)("QUOTATION TO INVOICE", Sub(dialog) MainWindowSession.Click(dialog.btnClose)).Enabled)
     End Sub
 
     <Fact>
     Public Sub TheCashToInvoiceExitHandsTheMainWindowBack()
-        Assert.True(MainAfterTheTilesDialog(Of frmCashToInvoice)("CASH TO INVOICE", Function(dialog) dialog.btnExit).Enabled)
+        Assert.True(MainAfterTheTilesDialog(Of frmCashToInvoice)("CASH TO INVOICE", Sub(dialog) WindowActions.Click(dialog.MetroToolbar1, dialog.btnExit)).Enabled)
     End Sub
 
     ''' <summary>
