@@ -79,7 +79,7 @@ Partial Public Class frmCashToInvoice
     End Function
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles btnExit.Click
-        Me.DialogResult = DialogResult.Cancel : Me.Dispose()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub OnFormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed

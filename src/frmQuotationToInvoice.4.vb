@@ -74,7 +74,7 @@ Partial Public Class frmQuotationToInvoice
     End Function
 
     Private Sub CloseForm(sender As Object, e As EventArgs) Handles btnClose.Click
-        Me.DialogResult = DialogResult.Cancel : Me.Dispose()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles Me.Load

@@ -32,8 +32,10 @@ Partial Public Class frmStartControl
 
     Private Sub ShowQuotationDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TileQuoToInv.Click
         Dim iResult As DialogResult
-        ' ShowDialog blocks until the dialog is closed.
+        ' ShowDialog blocks until the dialog is closed; the dialog is disposed once it has returned,
+        ' not inside its own click (under Mono that can leave ShowDialog waiting).
         iResult = frmQuotationToInvoice.ShowDialog()
+        frmQuotationToInvoice.Dispose()
     End Sub
 
     Private Sub OpenInvoice(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -83,6 +85,7 @@ Partial Public Class frmStartControl
     Private Sub ShowInvoiceDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TileCashToInvoice.Click
         Dim iResult As DialogResult
         iResult = frmCashToInvoice.ShowDialog()
+        frmCashToInvoice.Dispose()
 
     End Sub
 
