@@ -21,7 +21,7 @@ Partial Public Class arReceiptTaxA4
 	End Sub
 	Private Sub UpdatePageIndex(sender As Object, e As System.EventArgs) Handles Me.ReportStart
 		If _fetchKey < 1 Then
-			_fetchKey = 0
+			_fetchKey = 1
 		Else
 			_fetchKey += 1
 		End If
