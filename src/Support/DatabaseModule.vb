@@ -54,6 +54,7 @@ Module DatabaseModule
             Dim conStr As String = StringTable2.GetString(280225)
             conStr = conStr & StringTable2.GetString(280298) & DB_Path
 
+            If Connection IsNot Nothing Then Connection.Dispose()
             Connection = New OleDbConnection(conStr)
             Connection.ConnectionString = conStr
 
@@ -80,6 +81,7 @@ Module DatabaseModule
             conStr = conStr & StringTable2.GetString(280298) & DB_Path
             ' Connection is replaced before Open. After a failed Open it holds the new unopened
             ' connection while the caller gets Nothing.
+            If Connection IsNot Nothing Then Connection.Dispose()
             Connection = New OleDbConnection(conStr)
             If CInt(Connection.State) = ResourceReader.ReadInt32(144204) Then
                 Connection.Open()
@@ -278,6 +280,8 @@ Module DatabaseModule
                 result = recordReader.Item(StringTable2.GetString(11681)).ToString()
                 ' Returning here ends the lookup at the first row, and further rows are never
                 ' read.
+                recordReader.Close()
+                recordCommand.Dispose()
                 Return result
             End While
 
