@@ -490,7 +490,8 @@ Namespace Global.Support
         Function IsValidImageFile(ByVal filepath As String) As Boolean
             Dim retval As Boolean
             Try
-                Dim img As Image = SelfHolder013.Invoke(filepath)
+                Using img As Image = SelfHolder013.Invoke(filepath)
+                End Using
             Catch ex As OutOfMemoryException
                 NavigationBar.Invoke(ex)
                 retval = ResourceReader.ReadInt32(145492) <> 0
