@@ -5,12 +5,17 @@ Partial Public Class arBarcodeA4
     Private lngItemCntr As Integer
     Private lngTotalItems As Integer
     Private lngRptTicTac As Integer
+    Private imgLogo As Image
 
     ''' <summary>
     ''' Runs once for each label FetchData allows, and fills it from grid row lngCurrentItem - 1,
     ''' since lngCurrentItem is 1-based.
     ''' </summary>
     Private Sub Detail1_Format(sender As Object, e As EventArgs) Handles Detail1.Format
+        Do While lngItemCntr = 0 AndAlso lngCurrentItem < frmBarcodeMain.listBarcode.RowCount
+            lngCurrentItem = lngCurrentItem + 1
+            lngItemCntr = CInt(frmBarcodeMain.listBarcode.Rows(lngCurrentItem - 1).Cells(3).Value)
+        Loop
         Barcode1.Text = CStr(frmBarcodeMain.listBarcode.Rows(lngCurrentItem - 1).Cells(0).Value)
         txtProductName.Text = CStr(frmBarcodeMain.listBarcode.Rows(lngCurrentItem - 1).Cells(1).Value)
         ' Cell 2 must convert to Double; for example, 3.5 prints as "Price: 3.50 €".
@@ -26,7 +31,7 @@ Partial Public Class arBarcodeA4
         'each row is printed as many times as its quantity says
         lngItemCntr = lngItemCntr - 1
         ' lngItemCntr holds the copies of the current row still to print. With quantities 2 and 3,
-        ' the labels come out A, A, B, B, B. Quantities are assumed to be at least 1.
+        ' the labels come out A, A, B, B, B.
         If lngItemCntr = 0 Then
             lngCurrentItem = lngCurrentItem + 1
             ' After the last row's final copy, lngCurrentItem passes RowCount, and this guard
@@ -38,7 +43,12 @@ Partial Public Class arBarcodeA4
 
         If File.Exists(Support.DatabaseModule.MessageText & Support.RecordStore.Defaults.LogoFile) Then
             If frmBarcodeMain.ShowLogoCheckBox.Checked Then
-                Picture1.Image = Image.FromFile(Support.DatabaseModule.MessageText & Support.RecordStore.Defaults.LogoFile)
+                If imgLogo Is Nothing Then
+                    Using img As Image = Image.FromFile(Support.DatabaseModule.MessageText & Support.RecordStore.Defaults.LogoFile)
+                        imgLogo = New Bitmap(img)
+                    End Using
+                End If
+                Picture1.Image = imgLogo
                 Picture1.SizeMode = DataDynamics.ActiveReports.SizeModes.Zoom
                 Picture1.Visible = True
             Else
