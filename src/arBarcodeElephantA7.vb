@@ -18,6 +18,7 @@ Public Class arBarcodeElephantA7
     Dim yposition As Integer
     Dim lastitem As Integer
     Dim currentrow As Integer
+    Dim logoImage As System.Drawing.Image
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
@@ -27,6 +28,10 @@ Public Class arBarcodeElephantA7
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
+            If logoImage IsNot Nothing Then
+                logoImage.Dispose()
+                logoImage = Nothing
+            End If
         End If
         MyBase.Dispose(disposing)
     End Sub
@@ -205,6 +210,10 @@ Public Class arBarcodeElephantA7
 
         ElseIf currentrow >= CDbl(ReportContext.ActiveDocument.BarcodeForm.BeginA7ComboBox.Text) Then
             PrintSticker()
+            Do While yposition = 0 AndAlso header < ReportContext.ActiveDocument.BarcodeForm.listBarcode.RowCount
+                header = header + 1
+                yposition = CInt(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(header - 1).Cells(3).Value)
+            Loop
             Barcode1.Text = CStr(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(header - 1).Cells(0).Value)
             txtProductName.Text = CStr(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(header - 1).Cells(1).Value)
             txtPriceCash.Text = "Price " & Format(CDbl(ReportContext.ActiveDocument.BarcodeForm.listBarcode.Rows(header - 1).Cells(2).Value), "#,##0.00") & " Baht"
@@ -226,7 +235,10 @@ Public Class arBarcodeElephantA7
 
             If System.IO.File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                 If ReportContext.ActiveDocument.BarcodeForm.ShowLogoCheckBox.Checked Then
-                    Picture1.Image = System.Drawing.Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    If logoImage Is Nothing Then
+                        logoImage = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DatabaseModule.MessageText & RecordStore.Product.LogoFile)))
+                    End If
+                    Picture1.Image = logoImage
                     Picture1.Sizing = DataDynamics.ActiveReports.SizeModes.Zoom
                     Picture1.Visible = True
                 Else
