@@ -135,6 +135,10 @@ Private WithEvents lblDemo As DataDynamics.ActiveReports.Label
         ' because ReportStart cleared it and blanks always come before the first label.
         If MaxRecordsPerPage >= Val(Support.ReportContext.ActiveDocument.oStore.BeginA5ComboBox.Text) Then
             setAllMarks()
+            Do While C = 0 AndAlso HorizontalOffset < Support.ReportContext.ActiveDocument.oStore.listBarcode.RowCount
+                HorizontalOffset += 1
+                C = CInt(Support.ReportContext.ActiveDocument.oStore.listBarcode.Rows(HorizontalOffset - 1).Cells(3).Value)
+            Loop
             ' HorizontalOffset is a 1-based row index. Cells 0 to 3 hold barcode, name, price and
             ' copy count.
             Me.Barcode1.Text = CStr(Support.ReportContext.ActiveDocument.oStore.listBarcode.Rows(HorizontalOffset - 1).Cells(0).Value)
