@@ -9,7 +9,7 @@ Partial Public Class arCashReceiptTaxA4
 	Private Sub SetupReport(sender As Object, e As System.EventArgs) Handles Me.ReportStart
 		Dim settings As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
 		settings.Margins.Bottom = ActiveReport.CmToInch(ResourceReader.ReadSingle(153588))
-		settings.Margins.Left = ResourceReader.ReadSingle(153592)
+		settings.Margins.Left = ActiveReport.CmToInch(ResourceReader.ReadSingle(153592))
 		settings.Margins.Right = ActiveReport.CmToInch(ResourceReader.ReadSingle(153596))
 		settings.Margins.Top = ActiveReport.CmToInch(ResourceReader.ReadSingle(153600))
 		settings.Orientation = CType(ResourceReader.ReadInt32(153604), PageOrientation)
