@@ -64,6 +64,7 @@ Partial Public Class arCashReceiptTaxA5
             Else
                 blnCondicion = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If blnCondicion Then
+                    InstanceHolder113.Apply(picture01, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Apply(picture01, ResourceReader.ReadInt32(157356) <> 0)
                     RouteHolder.Apply(picture01)
                 Else
