@@ -89,6 +89,9 @@ Partial Public Class arCoverPage
         Else
             txtCompanyAddress.Text = "" & RecordStore.Defaults.Address & StringTable2.GetString(130359) & Trim(RecordStore.Defaults.City) & StringTable2.GetString(69588) & Trim(RecordStore.Defaults.Province) & StringTable2.GetString(69588) & Trim(RecordStore.Defaults.PostalCode) & StringTable2.GetString(130359) & phoneText
         End If
+        If contactText <> "" Then
+            txtCompanyAddress.Text = txtCompanyAddress.Text & StringTable2.GetString(130359) & contactText
+        End If
 
         txtClientName.Text = frmDetail.txtClientName.Text
         clientAddress = Trim(frmDetail.txtAddress.Text)
