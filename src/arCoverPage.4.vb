@@ -75,9 +75,14 @@ Partial Public Class arCoverPage
         If My.Forms.frmInvoiceDetail.chkDiscount.Checked Then
             lblDiscount.Visible = True
             txtDiscount.Visible = True
-            ' CDbl throws if the discount text is empty or not numeric while the box is
+            ' An empty or non-numeric discount text leaves the box blank while the box is
             ' checked. Example: 1234.5 becomes "1,234.50".
-            txtDiscount.Text = Format(CDbl(My.Forms.frmInvoiceDetail.txtDiscount.Text), "#,##0.00")
+            Dim dDiscount As Double
+            If Double.TryParse(My.Forms.frmInvoiceDetail.txtDiscount.Text, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, dDiscount) Then
+                txtDiscount.Text = Format(dDiscount, "#,##0.00")
+            Else
+                txtDiscount.Text = BLANK_STRING
+            End If
         Else
             lblDiscount.Visible = False
             txtDiscount.Visible = False
