@@ -23,7 +23,7 @@ Partial Public Class arInvBillA4
                 ' Only the part before the first "." is compared to zero. For example, "0.75"
                 ' prints 0.75 and "12.50" prints blank.
                 Dim invBuyPrice As String() = .txtInvBuyPrice.Text.Split(".")
-                If (invBuyPrice(0)) = 0 Then
+                If .txtInvBuyPrice.Text <> "" AndAlso (invBuyPrice(0)) = 0 Then
                     Me.txtInvbuyDel.Text = Math.Round(.txtInvBuyPrice.Text, 2)
                 Else
                     Me.txtInvbuyDel.Text = ""
@@ -68,7 +68,7 @@ Partial Public Class arInvBillA4
                         Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
                                                 + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + GetTrsltn("This") + " " + CStr(Math.Abs(.txtPercentValue.Text)) + " ", "")
                     ElseIf IsChecked(.radioValue) Then
-                        Me.txtOrderArabicDiscount.Text = IIf(.txtPercentValue.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
+                        Me.txtOrderArabicDiscount.Text = IIf(.txtORDERDISCOUNTVALUE.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
                                                 + CStr(Math.Abs(.txtTotalDiscValue.Text)) + " " + GetTrsltn("Currency") + " " + CStr(Math.Abs(.txtORDERDISCOUNTVALUE.Text)) + " ", "")
                     ElseIf IsChecked(.rdSlice) Then
                         Me.txtOrderArabicDiscount.Text = IIf(.txtOrderSliceQTY.Text <> "0", GetTrsltn("DiscCulc") + " " + .txtCurrencysym.Text + " " _
