@@ -33,6 +33,7 @@ Partial Public Class arQuotationA4
             Else
                 check = Support.SlotHolder115.Invoke(Support.DayHolder.Invoke(Support.DatabaseModule.MessageText, Support.StringTable2.GetString(295691)))
                 If check Then
+                    Support.InstanceHolder113.Apply(picLogo, Support.SelfHolder013.Invoke(Support.DayHolder.Invoke(Support.DatabaseModule.MessageText, Support.StringTable2.GetString(295691))))
                     Support.Holder009.Apply(picLogo, Support.ResourceReader.ReadInt32(168544) <> 0)
                     Support.RouteHolder.Apply(picLogo)
                 Else
@@ -226,7 +227,7 @@ Partial Public Class arQuotationA4
         Support.ProtectedSelfHolder040.Apply(txtPaymentTerms, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtPaymentTerms))))
         Support.ProtectedSelfHolder040.Apply(txtReference, Support.DayHolder.Invoke("", Support.SelfHolder042.Invoke(Support.Holder045.Apply(frm.txtReference))))
         Support.ProtectedSelfHolder040.Apply(txtQuotationNo, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtQuoteNo)))
-        check = Support.SlotHolder078.Invoke(Support.PloverHolder.Apply(frm.txtPaymentTerms), Support.ResourceReader.ReadInt32(169000), Support.ResourceReader.ReadInt32(169004) <> 0)
+        check = Support.SlotHolder078.Invoke(Support.PloverHolder.Apply(frm.txtAddress), Support.ResourceReader.ReadInt32(169000), Support.ResourceReader.ReadInt32(169004) <> 0)
         If check Then
             Support.ProtectedSelfHolder040.Apply(txtAddressLine, Support.Holder045.Apply(frm.txtAddress))
         End If
