@@ -48,7 +48,11 @@ Partial Public Class arQuotationA402
                 txtEntFax.Text = String.Format("{0} {1}", cEnt.GetPhoneFaxNo, cEnt.sFaxEN)
                 txtAddress.Text = String.Format("{0} {1}{2}{3}{4}{5}{6}", cEnt.sAddressEN, cEnt.sCityEN, cEnt.sZip, cEnt.sCityPrepositionEN, cEnt.GetCountry.sDescrEN, cEnt.GetPhoneFaxNo, cEnt.sPhoneEN)
         End Select
-        txtEntEMail.Text = cEnt.sEMail & cEnt.sEmailPEC
+        If (Not String.IsNullOrEmpty(cEnt.sEMail)) AndAlso (Not String.IsNullOrEmpty(cEnt.sEmailPEC)) Then
+            txtEntEMail.Text = cEnt.sEMail & cVar.sSp & cEnt.sEmailPEC
+        Else
+            txtEntEMail.Text = cEnt.sEMail & cEnt.sEmailPEC
+        End If
         txtEntWebSite.Text = cEnt.sWeb
 
         sNotification2 = String.Empty
@@ -76,13 +80,13 @@ Partial Public Class arQuotationA402
             End If
         End If
 
-        ' The additional notification follows cEnt.sNotes after two line breaks. When there is
-        ' none, the field shows sNotes alone.
+        ' The additional notification follows the combined notes after two line breaks. When there is
+        ' none, the field shows the combined notes alone.
         If (sNotification <> String.Empty) Then
             sNotification = cVar.sCRLF & cVar.sCRLF & sNotification
-            txtEntNoteFirstLine.Text = String.Format("{0}{1}", cEnt.sNotes, sNotification)
+            txtEntNoteFirstLine.Text = String.Format("{0}{1}", sNotification2, sNotification)
         Else
-            txtEntNoteFirstLine.Text = String.Format("{0}", cEnt.sNotes)
+            txtEntNoteFirstLine.Text = String.Format("{0}", sNotification2)
         End If
 
         ' The logo is hidden by default and appears only on familiar documents that have a logo
