@@ -6,7 +6,7 @@ Partial Public Class arReceiptA4
     Private Sub ConfigurePage(sender As Object, e As EventArgs) Handles Me.ReportStart
         With PageSettings
             .Margins.Left = CmToInch(ResourceReader.ReadSingle(181704))
-            .Margins.Right = ResourceReader.ReadSingle(181708)
+            .Margins.Right = CmToInch(ResourceReader.ReadSingle(181708))
             .Margins.Top = CmToInch(ResourceReader.ReadSingle(181712))
             .Margins.Bottom = CmToInch(ResourceReader.ReadSingle(181716))
             .Orientation = CType(ResourceReader.ReadInt32(181720), DataDynamics.ActiveReports.Document.PageOrientation)
