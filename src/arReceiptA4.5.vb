@@ -68,6 +68,7 @@ Partial Public Class arReceiptA4
                 ' This falls back first to a second image path and then to
                 ' LogoImageHolder.LogoImage, so picLogo always gets an image on this branch.
                 If SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
+                    InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(182056) <> 0)
                     RouteHolder.Invoke(Me.picLogo)
                 Else
