@@ -117,6 +117,7 @@ Partial Public Class arReceiptA401
             Else
                 check = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If check Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(185880) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
