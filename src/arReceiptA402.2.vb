@@ -10,7 +10,7 @@ Partial Public Class arReceiptA402
 
         With ps
             .Margins.Top = Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(189348))
-            .Margins.Bottom = Support.ResourceReader.ReadSingle(189352)
+            .Margins.Bottom = Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(189352))
             .Margins.Left = Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(189356))
             .Margins.Right = Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(189360))
             .Orientation = CType(Support.ResourceReader.ReadInt32(189364), DataDynamics.ActiveReports.Document.PageOrientation)
