@@ -4,6 +4,10 @@ Imports Support
 Partial Public Class arReceiptA402
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+    Private signatureImage As Image
+
     ''' <summary>
     ''' Fills the receipt from the active document's invoice detail form. With no invoice number
     ''' only the amount and note fields are blanked. Company name, receipt number and both
@@ -41,12 +45,13 @@ Partial Public Class arReceiptA402
 
             If oDetailForm.chkDetailed.Checked Then
                 ' CDbl throws on empty or non-numeric text, so every amount box on the form
-                ' must hold a number whenever the detailed option is checked.
+                ' must hold a number whenever the detailed option is checked, except the
+                ' discount and deposit boxes, where a blank counts as zero.
                 Me.txtTotal.Text = Format(CDbl(oDetailForm.txtTotal.Text), StringTable2.GetString(9062))
                 Me.txtAmountPaid.Text = Format(CDbl(oDetailForm.txtPaid.Text), StringTable2.GetString(9062))
                 Me.lblReceivedFrom.Text = StringTable2.GetString(295484) & oDetailForm.txtCustomer.Text & StringTable2.GetString(10647)
-                Me.txtDiscount.Text = Format(CDbl(oDetailForm.txtDiscount.Text), StringTable2.GetString(9062))
-                Me.txtAdvance.Text = Format(CDbl(oDetailForm.txtDeposit.Text), StringTable2.GetString(9062))
+                Me.txtDiscount.Text = Format(If(Trim(oDetailForm.txtDiscount.Text) = "", 0.0, CDbl(oDetailForm.txtDiscount.Text)), StringTable2.GetString(9062))
+                Me.txtAdvance.Text = Format(If(Trim(oDetailForm.txtDeposit.Text) = "", 0.0, CDbl(oDetailForm.txtDeposit.Text)), StringTable2.GetString(9062))
 
                 If oDetailForm.cboPaymentType.SelectedIndex = ResourceReader.ReadInt32(189472) Then
                     ' Balance is parsed back from the already formatted receipt texts, so any
@@ -130,7 +135,8 @@ Partial Public Class arReceiptA402
             ' set. Image.FromFile keeps the file open while the image lives.
             If RecordStore.Product.ShowLogo Then
                 If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-                    Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    Me.picLogo.Image = logoImage
                     Me.picLogo.Visible = ResourceReader.ReadInt32(189580) <> 0
                 Else
                     Me.picLogo.Visible = ResourceReader.ReadInt32(189584) <> 0
@@ -141,7 +147,8 @@ Partial Public Class arReceiptA402
 
             If RecordStore.Product.ShowSignature Then
                 If File.Exists(DatabaseModule.MessageText & RecordStore.Product.SignatureFile) Then
-                    Me.picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SignatureFile)
+                    If signatureImage Is Nothing Then signatureImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SignatureFile)
+                    Me.picSignature.Image = signatureImage
                     Me.picSignature.Visible = ResourceReader.ReadInt32(189592) <> 0
                 Else
                     Me.picSignature.Visible = ResourceReader.ReadInt32(189596) <> 0
@@ -155,13 +162,17 @@ Partial Public Class arReceiptA402
                 ' flag. If they differ, the label keeps its designed text and font.
                 If (Trim(RecordStore.Product.HeaderText) = "") = (ResourceReader.ReadInt32(189612) <> 0) Then
                     Me.lblHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.HeaderText & StringTable2.GetString(24774)
+                    Dim oldHeaderFont As Font = Me.lblHeader.Font
                     Me.lblHeader.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189616))
+                    If oldHeaderFont IsNot Nothing Then oldHeaderFont.Dispose()
                 End If
             End If
 
             If RecordStore.Product.ShowSubHeader Then
                 Me.lblSubHeader.Text = StringTable2.GetString(303845) & RecordStore.Product.SubHeaderText & StringTable2.GetString(24774)
+                Dim oldSubHeaderFont As Font = Me.lblSubHeader.Font
                 Me.lblSubHeader.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189620))
+                If oldSubHeaderFont IsNot Nothing Then oldSubHeaderFont.Dispose()
             End If
 
             ' The header date needs both the product setting and the form checkbox. The footer
@@ -169,13 +180,17 @@ Partial Public Class arReceiptA402
             If RecordStore.Product.ShowDate Then
                 If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
                     Me.lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                    Dim oldDateFont As Font = Me.lblDate.Font
                     Me.lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189624))
+                    If oldDateFont IsNot Nothing Then oldDateFont.Dispose()
                 End If
             End If
 
             If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
                 Me.lblFooterDate.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                Dim oldFooterDateFont As Font = Me.lblFooterDate.Font
                 Me.lblFooterDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(189628))
+                If oldFooterDateFont IsNot Nothing Then oldFooterDateFont.Dispose()
             End If
 
             oDetailForm = InvoiceDetailFormHolder.Form
