@@ -131,6 +131,7 @@ Partial Public Class arReceiptA404
                 ' LogoImageHolder.LogoImage.
                 flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If flag Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(198196) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
