@@ -116,6 +116,7 @@ Partial Public Class arReceiptA405
             Else
                 blnResult = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If blnResult Then
+                    InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(201284) <> 0)
                     RouteHolder.Invoke(Me.picLogo)
                 Else
