@@ -3,6 +3,9 @@ Imports Support
 Partial Public Class arReceiptA406
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    Private logoImage As Image
+    Private signatureImage As Image
+
     ''' <summary>
     ''' Runs for each detail section and copies values from the open invoice entry form into the
     ''' receipt controls.
@@ -72,7 +75,10 @@ Partial Public Class arReceiptA406
                     ' The image is loaded only when the file exists, and a missing file does not
                     ' stop the receipt.
                     If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-                        Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                        If logoImage Is Nothing Then
+                            logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                        End If
+                        Me.picLogo.Image = logoImage
                         Me.picLogo.Visible = ResourceReader.ReadInt32(204624) <> 0
                     Else
                         Me.picLogo.Visible = ResourceReader.ReadInt32(204628) <> 0
@@ -82,7 +88,10 @@ Partial Public Class arReceiptA406
                 End If
                 If RecordStore.Product.ShowSignature Then
                     If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Product.SignatureFile) Then
-                        Me.picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SignatureFile)
+                        If signatureImage Is Nothing Then
+                            signatureImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SignatureFile)
+                        End If
+                        Me.picSignature.Image = signatureImage
                         Me.picSignature.Visible = ResourceReader.ReadInt32(204636) <> 0
                     Else
                         Me.picSignature.Visible = ResourceReader.ReadInt32(204640) <> 0
@@ -95,19 +104,25 @@ Partial Public Class arReceiptA406
                     ' even when empty.
                     If Not (Trim(RecordStore.Product.TopNote) = "") Then
                         Me.lblTopNote.Text = StringTable2.GetString(303845) & RecordStore.Product.TopNote & StringTable2.GetString(24774)
+                        Dim oldTopNoteFont As Font = Me.lblTopNote.Font
                         Me.lblTopNote.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(204660))
+                        If oldTopNoteFont IsNot Nothing Then oldTopNoteFont.Dispose()
                     End If
                 End If
                 If RecordStore.Product.ShowBottomNote Then
                     Me.lblBottomNote.Text = StringTable2.GetString(303845) & RecordStore.Product.BottomNote & StringTable2.GetString(24774)
+                    Dim oldBottomNoteFont As Font = Me.lblBottomNote.Font
                     Me.lblBottomNote.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(204664))
+                    If oldBottomNoteFont IsNot Nothing Then oldBottomNoteFont.Dispose()
                 End If
                 If RecordStore.Product.ShowDate Then
                     ' The date prints only when both the product setting and the form's checkbox
                     ' are on.
                     If My.Forms.frmInvoiceDetail.chkDate.Checked Then
                         Me.lblDate.Text = Format(My.Forms.frmInvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
+                        Dim oldDateFont As Font = Me.lblDate.Font
                         Me.lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(204668))
+                        If oldDateFont IsNot Nothing Then oldDateFont.Dispose()
                     End If
                 End If
             End With
