@@ -112,6 +112,7 @@ Partial Public Class arReceiptA406
                 ' When the product logo is not shown, a fixed image file in the same folder is
                 ' tried first. The built-in LogoImage is the fallback.
                 If SlotHolder115.Execute(DatabaseModule.MessageText & StringTable2.GetString(295691)) Then
+                    Me.picLogo.Image = SelfHolder013.Execute(DatabaseModule.MessageText & StringTable2.GetString(295691))
                     Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(204756) <> 0)
                     RouteHolder.Invoke(Me.picLogo)
                 Else
