@@ -9,7 +9,7 @@ Partial Public Class arReceiptA407
     Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim c As PageSettings = Me.PageSettings
         c.Margins.Top = CmToInch(Global.Support.ResourceReader.ReadSingle(208064))
-        c.Margins.Bottom = Global.Support.ResourceReader.ReadSingle(208068)
+        c.Margins.Bottom = CmToInch(Global.Support.ResourceReader.ReadSingle(208068))
         c.Margins.Left = CmToInch(Global.Support.ResourceReader.ReadSingle(208072))
         c.Margins.Right = CmToInch(Global.Support.ResourceReader.ReadSingle(208076))
         c.Orientation = CType(Global.Support.ResourceReader.ReadInt32(208080), PageOrientation)
