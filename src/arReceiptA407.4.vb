@@ -40,9 +40,9 @@ Partial Public Class arReceiptA407
                     txtOtrosDescuentos.Text = Format(CDbl(.txtOtrosValores.Text), StringTable2.GetString(9062))
 
                     If .cmbTipoDocumento.SelectedIndex = ResourceReader.ReadInt32(208188) Then
-                        txtNeto.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text) - CDbl(txtOtrosDescuentos.Text), StringTable2.GetString(9062))
+                        txtNeto.Text = Format(CDbl(txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text) - CDbl(txtOtrosDescuentos.Text), StringTable2.GetString(9062))
                     Else
-                        txtNeto.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text), StringTable2.GetString(9062))
+                        txtNeto.Text = Format(CDbl(txtSubtotal.Text) - CDbl(txtDescuento.Text) - CDbl(txtRetencion.Text), StringTable2.GetString(9062))
                     End If
 
                     txtTotal.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
@@ -50,7 +50,7 @@ Partial Public Class arReceiptA407
 
                     If .chkConcepto.Checked Then
                         ' Removes every occurrence of the string before trimming the result.
-                        txtConcepto.Text = "" & Replace(.txtConcepto.Text, StringTable2.GetString(232), "").Trim()
+                        txtConcepto.Text = "" & Trim(Replace(.txtConcepto.Text, StringTable2.GetString(232), ""))
                     Else
                         txtConcepto.Text = ""
                     End If
