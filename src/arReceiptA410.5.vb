@@ -101,6 +101,7 @@ Partial Public Class arReceiptA410
                 ' the second logo name first, then LogoImageHolder.LogoImage.
                 flag = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If flag Then
+                    InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Apply(picLogo, ResourceReader.ReadInt32(219896) <> 0)
                     RouteHolder.Apply(picLogo)
                 Else
