@@ -297,7 +297,7 @@ Partial Public Class arReceiptForm5Layer
         Me.txtReceiptNum_5.Height = 0.2!
         Me.txtReceiptNum_5.Left = 2.791667!
         Me.txtReceiptNum_5.Name = "txtReceiptNum_5"
-        Me.txtReceiptNum_5.Style = "font-size: 0.1!; "
+        Me.txtReceiptNum_5.Style = "font-family: Times New Roman; font-size: 10pt; "
         Me.txtReceiptNum_5.Text = "NUmber"
         Me.txtReceiptNum_5.Top = 2.979167!
         Me.txtReceiptNum_5.Width = 0.71875!
