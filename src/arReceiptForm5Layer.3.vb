@@ -75,7 +75,7 @@ Partial Public Class arReceiptForm5Layer
     Private Sub HandleReportStart(ByVal sender As System.Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Left = CmToInch(Support.ConstantTable.ReadSingle(221292))
-            .Margins.Right = Support.ConstantTable.ReadSingle(221296)
+            .Margins.Right = CmToInch(Support.ConstantTable.ReadSingle(221296))
             ' The top margin is the base margin plus the user's VerticalOffset, each converted
             ' from cm. The offset is first divided by a stored factor, and that Double result is
             ' narrowed to Single.
