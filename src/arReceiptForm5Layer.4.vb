@@ -7,6 +7,9 @@ Imports Support
 Partial Public Class arReceiptForm5Layer
     Inherits ActiveReport
 
+    ' Set by the first detail format, which loads the images and shifts the fields once.
+    Private fieldsPlaced As Boolean
+
 #Region "Set Fields On Page Header"
 
 
@@ -44,9 +47,9 @@ Partial Public Class arReceiptForm5Layer
                         ' When the VAT type matches the index read from resources, VAT is also
                         ' taken out of net: subtotal 100, discounts 10, VAT 9 gives 81, otherwise
                         ' 90.
-                        txtNetAmount.Text = Format(CDbl(.txtSubTotal.Text) - CDbl(txtDiscount.Text) - CDbl(txtVat.Text), StringTable2.GetString(9062))
+                        txtNetAmount.Text = Format(CDbl(txtSubTotal.Text) - CDbl(txtDiscount.Text) - CDbl(txtVat.Text), StringTable2.GetString(9062))
                     Else
-                        txtNetAmount.Text = Format(CDbl(.txtSubTotal.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
+                        txtNetAmount.Text = Format(CDbl(txtSubTotal.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                     End If
                     txtGrandTotal.Text = Format(CDbl(.txtGrandTotal.Text), StringTable2.GetString(9062))
                     ' Converts the formatted total, not the form's raw value.
@@ -72,7 +75,11 @@ Partial Public Class arReceiptForm5Layer
                 ' The path is MessageText joined with the file name; a missing file hides the
                 ' picture instead of failing.
                 If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    If Not fieldsPlaced Then
+                        Using img As Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                            picLogo.Image = New Bitmap(img)
+                        End Using
+                    End If
                     picLogo.Visible = True
                 Else
                     picLogo.Visible = False
@@ -83,7 +90,11 @@ Partial Public Class arReceiptForm5Layer
 
             If RecordStore.Product.ShowSignature Then
                 If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Product.SignatureFile) Then
-                    picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SignatureFile)
+                    If Not fieldsPlaced Then
+                        Using img As Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SignatureFile)
+                            picSignature.Image = New Bitmap(img)
+                        End Using
+                    End If
                     picSignature.Visible = True
                 Else
                     picSignature.Visible = False
@@ -93,17 +104,20 @@ Partial Public Class arReceiptForm5Layer
             End If
 
             With frmSetMargin
-                ' Each Top grows from its current value, so every run of this handler moves the
-                ' fields by another TopOffset.
-                txtSubTotal.Top = txtSubTotal.Top + AppFlags.TopOffset
-                txtDiscount.Top = txtDiscount.Top + AppFlags.TopOffset
-                txtNetAmount.Top = txtNetAmount.Top + AppFlags.TopOffset
-                txtVat.Top = txtVat.Top + AppFlags.TopOffset
-                txtGrandTotal.Top = txtGrandTotal.Top + AppFlags.TopOffset
-                txtGrandTotalLocal.Top = txtGrandTotalLocal.Top + AppFlags.TopOffset
-                txtNote.Top = txtNote.Top + AppFlags.TopOffset
-                picSignature.Top = picSignature.Top + AppFlags.TopOffset
-                picLogo.Top = picLogo.Top + AppFlags.TopOffset
+                ' Each Top grows from its current value, so the shift is applied only on the
+                ' first run of this handler.
+                If Not fieldsPlaced Then
+                    txtSubTotal.Top = txtSubTotal.Top + AppFlags.TopOffset
+                    txtDiscount.Top = txtDiscount.Top + AppFlags.TopOffset
+                    txtNetAmount.Top = txtNetAmount.Top + AppFlags.TopOffset
+                    txtVat.Top = txtVat.Top + AppFlags.TopOffset
+                    txtGrandTotal.Top = txtGrandTotal.Top + AppFlags.TopOffset
+                    txtGrandTotalLocal.Top = txtGrandTotalLocal.Top + AppFlags.TopOffset
+                    txtNote.Top = txtNote.Top + AppFlags.TopOffset
+                    picSignature.Top = picSignature.Top + AppFlags.TopOffset
+                    picLogo.Top = picLogo.Top + AppFlags.TopOffset
+                    fieldsPlaced = True
+                End If
             End With
         End If
     End Sub
