@@ -54,6 +54,7 @@ Partial Public Class arReceiptForm6Layer
 				' used instead.
 				blnResult = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
 				If blnResult Then
+					InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
 					Holder009.Apply(picLogo, ResourceReader.ReadInt32(222996) <> 0)
 					RouteHolder.Apply(picLogo)
 				Else
