@@ -52,6 +52,7 @@ Partial Public Class arReceiptNormal
             Else
                 condition = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If condition Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(225464) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
