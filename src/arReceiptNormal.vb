@@ -7,6 +7,8 @@ Partial Public Class arReceiptNormal
     Private _currentPage As Integer
     Private _runningTotal As Double
     Private _rowCount As Integer
+    ' The logo file, read once per report run and shown on every page.
+    Private _logo As Image
 
     ''' <summary>
     ''' Each call reads the grid row at index _rowCount and advances it at the end, so detail
@@ -85,7 +87,12 @@ Partial Public Class arReceiptNormal
                 If RecordStore.Product.ShowLogo Then
                     If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                         ' Image.FromFile keeps the logo file open until the image is disposed.
-                        picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                        If _logo Is Nothing Then
+                            Using loadedLogo As Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                                _logo = New Bitmap(loadedLogo)
+                            End Using
+                        End If
+                        picLogo.Image = _logo
                         picLogo.Visible = ResourceReader.ReadInt32(225436) <> 0
                     Else
                         picLogo.Visible = ResourceReader.ReadInt32(225440) <> 0
@@ -96,14 +103,18 @@ Partial Public Class arReceiptNormal
                 ' When the caption is off, lblCaption keeps its designer text and font.
                 If RecordStore.Product.ShowCaption Then
                     lblCaption.Text = StringTable2.GetString(303845) & RecordStore.Product.Caption & StringTable2.GetString(24774)
+                    Dim oldCaptionFont As Font = lblCaption.Font
                     lblCaption.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(225448))
+                    If oldCaptionFont IsNot Nothing Then oldCaptionFont.Dispose()
                 End If
                 If RecordStore.Product.ShowDate Then
                     ' The date prints only when both the product flag and the form checkbox
                     ' are set.
                     If ReportContext.ActiveDocument.frmInvoiceDetail.chkShowDate.Checked Then
                         lblDate.Text = Format(ReportContext.ActiveDocument.frmInvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
+                        Dim oldDateFont As Font = lblDate.Font
                         lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(225452))
+                        If oldDateFont IsNot Nothing Then oldDateFont.Dispose()
                     End If
                 End If
             End With
