@@ -42,7 +42,7 @@ Partial Public Class arReceiptNormal1
     Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim g As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
         g.Margins.Top = CmToInch(DesignMargin)
-        g.Margins.Bottom = DesignMargin
+        g.Margins.Bottom = CmToInch(DesignMargin)
         g.Margins.Left = CmToInch(DesignMargin)
         g.Margins.Right = CmToInch(DesignMargin)
 
