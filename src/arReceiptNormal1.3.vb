@@ -49,6 +49,7 @@ Partial Public Class arReceiptNormal1
             Else
                 test = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If test Then
+                    InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Apply(picLogo, ResourceReader.ReadInt32(228076) <> 0)
                     RouteHolder.Apply(picLogo)
                 Else
@@ -250,10 +251,9 @@ Partial Public Class arReceiptNormal1
             End If
             ProtectedSelfHolder040.Apply(txtCustomerProfession, DayHolder.Invoke("", Holder045.Apply(.txtProfession)))
             test = SlotHolder078.Invoke(PloverHolder.Apply(.txtCustomerName), ResourceReader.ReadInt32(228604), ResourceReader.ReadInt32(228608) <> 0)
-            ' txtCustomerLocation is only set here when the test passes. The city and post code
-            ' steps below read its current text back, so when this is skipped they build on
-            ' whatever the control already holds.
-            If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, Holder045.Apply(.txtAddress))
+            ' txtCustomerLocation gets the address when the test passes and is cleared otherwise.
+            ' The city and post code steps below read its current text back and build on it.
+            If test Then ProtectedSelfHolder040.Apply(txtCustomerLocation, Holder045.Apply(.txtAddress)) Else ProtectedSelfHolder040.Apply(txtCustomerLocation, "")
             ' City and post code are appended with their own separators, covering both, city
             ' alone, or post code alone. The last branch keeps the text unchanged.
             test = (If(SlotHolder106.Invoke(Holder045.Apply(._customerAmphurTextBox), "", ResourceReader.ReadInt32(228612) <> 0) = ResourceReader.ReadInt32(228616), 1, 0) = ResourceReader.ReadInt32(228620)) And (If(SlotHolder106.Invoke(Holder045.Apply(._postCodeTextBox), "", ResourceReader.ReadInt32(228624) <> 0) = ResourceReader.ReadInt32(228628), 1, 0) = ResourceReader.ReadInt32(228632))
