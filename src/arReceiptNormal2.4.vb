@@ -259,7 +259,7 @@ Partial Public Class arReceiptNormal2
         ' The whole line is proper-cased, so each word starts upper-case and the rest of it turns
         ' lower-case.
         txCustomerAddressLine2.Text = StrConv(CurrentActiveReports.mCustomerAddress2 _
-                                              & CurrentActiveReports.mCustomerCity & " " _
+                                              & " " & CurrentActiveReports.mCustomerCity & " " _
                                                & CurrentActiveReports.mCustomerState & " " _
                                                 & CurrentActiveReports.mCustomerPinCode, vbProperCase)
 
@@ -303,10 +303,9 @@ Partial Public Class arReceiptNormal2
 
                 If (cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnSrNoAdditionRowNo")) = lintRowCount) Then
 
-                    ' Sr. No is always written to row 0; its configured row number only chooses
-                    ' the pass on which that happens. Like every field here it reads
-                    ' invoiceRow(0), so the table needs at least one entry.
-                    tblInvoiceDetails(0, cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnSrNoAdditionColumnNo"))).Value = invoiceRow(0).InvoiceSrNo.ToString 'Sr. No
+                    ' Sr. No is written to its configured row on the matching pass. Like every
+                    ' field here it reads invoiceRow(0), so the table needs at least one entry.
+                    tblInvoiceDetails(cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnSrNoAdditionRowNo")), cFun.CInt(cResources.GetString("InvoiceDetailsDataColumnSrNoAdditionColumnNo"))).Value = invoiceRow(0).InvoiceSrNo.ToString 'Sr. No
 
                 End If
 
@@ -529,6 +528,7 @@ Partial Public Class arReceiptNormal2
             ' This runs after the group block above, so cheques are listed even for groups where
             ' that block hid lblChequeno.
             lblChequeno.Visible = True
+            lblChequeno.Text = String.Empty
             Dim strAmountList As List(Of String) = CurrentActiveReports.mChequeAmount
             Dim stActualAmount As String = String.Empty
             Dim stCheque As String = String.Empty
@@ -542,7 +542,7 @@ Partial Public Class arReceiptNormal2
                 stBank = CurrentActiveReports.mBankName.Item(strIndex)
                 stBranch = CurrentActiveReports.mChequeBranch.Item(strIndex)
 
-                ' New lines go after whatever text the label already holds; each reads as "amount
+                ' Each cheque goes on its own line; each reads as "amount
                 ' (number,date,bank,branch)".
                 If Not lblChequeno.Text.ToString().Equals(String.Empty) AndAlso Not lblChequeno.Text Is Nothing Then
 
