@@ -5,6 +5,9 @@ Imports Support
 Partial Public Class arReceiptNormal3
     Inherits ActiveReport
 
+    ' The logo file, read once per report run and shown on every page.
+    Private oLogo As System.Drawing.Image
+
     Private Sub FormatDetail(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageHeaderBand.Format
 
         ' Blank receipt: only the amount and remark fields are cleared. Logo, caption and payment
@@ -72,9 +75,14 @@ Partial Public Class arReceiptNormal3
 
             If RecordStore.Product.ShowLogo Then
                 If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFileName) Then
-                    ' Each detail format loads a new image from the file. A file that exists but
+                    ' The first format loads the image from the file. A file that exists but
                     ' is not a valid image still throws.
-                    Me.picLogo.Image = System.Drawing.Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFileName)
+                    If oLogo Is Nothing Then
+                        Using oLoadedLogo As System.Drawing.Image = System.Drawing.Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFileName)
+                            oLogo = New System.Drawing.Bitmap(oLoadedLogo)
+                        End Using
+                    End If
+                    Me.picLogo.Image = oLogo
                     Me.picLogo.Visible = True
                 Else
                     Me.picLogo.Visible = False
@@ -85,13 +93,17 @@ Partial Public Class arReceiptNormal3
 
             If RecordStore.Product.ShowCaption Then
                 Me.lblCaption.Text = StringTable2.GetString(303845) & RecordStore.Product.CaptionText & StringTable2.GetString(24774)
+                Dim oldCaptionFont As System.Drawing.Font = Me.lblCaption.Font
                 Me.lblCaption.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(233748))
+                If oldCaptionFont IsNot Nothing Then oldCaptionFont.Dispose()
             End If
 
             If RecordStore.Product.ShowPaymentDate Then
                 If My.Forms.frmInvoiceDetail.chkShowPaymentDate.Checked Then
                     Me.lblPaymentDate.Text = Format(My.Forms.frmInvoiceDetail.dtpPaymentDate.Value, StringTable2.GetString(22572))
+                    Dim oldPaymentDateFont As System.Drawing.Font = Me.lblPaymentDate.Font
                     Me.lblPaymentDate.Font = New System.Drawing.Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(233752))
+                    If oldPaymentDateFont IsNot Nothing Then oldPaymentDateFont.Dispose()
                 End If
             End If
 
