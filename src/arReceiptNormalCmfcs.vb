@@ -18,7 +18,7 @@ Partial Public Class arReceiptNormal
         If _currentPage > RS.RecordCount Then
             e.EOF = CBool(_currentPage > RS.RecordCount)
         Else
-            e.EOF = CBool(_currentPage <= RS.RecordCount)
+            e.EOF = CBool(_currentPage > RS.RecordCount)
         End If
     End Sub
 
