@@ -106,6 +106,7 @@ Partial Public Class arReceiptTax5x9
             Else
                 blnCheck = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If blnCheck Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ConstantTable.ReadInt32(237304) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
