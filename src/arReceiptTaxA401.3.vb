@@ -11,7 +11,7 @@ Partial Public Class arReceiptTaxA401
             ' Stored values are centimetres; CmToInch converts them because page settings use
             ' inches.
             .Margins.Top = CmToInch(ResourceReader.ReadSingle(244588))
-            .Margins.Bottom = ResourceReader.ReadSingle(244592)
+            .Margins.Bottom = CmToInch(ResourceReader.ReadSingle(244592))
             .Margins.Left = CmToInch(ResourceReader.ReadSingle(244596))
             .Margins.Right = CmToInch(ResourceReader.ReadSingle(244600))
             .Orientation = CType(ResourceReader.ReadInt32(244604), PageOrientation)
