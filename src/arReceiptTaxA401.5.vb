@@ -111,6 +111,7 @@ Partial Public Class arReceiptTaxA401
                 AssetHolder2.Invoke(picLogo)
             Else
                 If SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(244868) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
