@@ -14,7 +14,7 @@ Partial Public Class arReceiptTaxA402
 
         ' These margins are read in centimetres and converted to inches for the page settings.
         secDataDefault.Margins.Right = CmToInch(Support.ResourceReader.ReadSingle(247900))
-        secDataDefault.Margins.Left = Support.ResourceReader.ReadSingle(247904)
+        secDataDefault.Margins.Left = CmToInch(Support.ResourceReader.ReadSingle(247904))
         secDataDefault.Margins.Top = CmToInch(Support.ResourceReader.ReadSingle(247908))
         secDataDefault.Margins.Bottom = CmToInch(Support.ResourceReader.ReadSingle(247912))
         secDataDefault.Orientation = CType(Support.ResourceReader.ReadInt32(247916), PageOrientation)
