@@ -45,7 +45,7 @@ Partial Public Class arReceiptTaxA402
                 Else
                     ' Val gives 0 for non-numeric text, so a bad value there prints a zero tax
                     ' instead of raising an error.
-                    txtTaxAmount_Text.Text = CStr(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247988)).Value) * CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247992)).Value) / ResourceReader.ReadDouble(247996) * Val(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(248004)).Value)))
+                    txtTaxAmount_Text.Text = Format(CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247988)).Value) * CDbl(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(247992)).Value) / ResourceReader.ReadDouble(247996) * Val(CStr(.dgvItems.Rows(_rowCount).Cells(ResourceReader.ReadInt32(248004)).Value)), StringTable2.GetString(9062))
                 End If
 
                 ' Reads back the tax text set just above, so it must come after both tax branches.
