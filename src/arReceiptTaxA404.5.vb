@@ -3,6 +3,10 @@ Imports System.IO
 Partial Public Class arReceiptTaxA404
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+    Private stampImage As Image
+
     ''' <summary>
     ''' Fills the top section before the report renders. It reads the active document's invoice
     ''' detail form, and it either blanks the amounts or copies and formats them. The seller
@@ -52,9 +56,9 @@ Partial Public Class arReceiptTaxA404
                     ' uses the rounding the format produced, not the form's raw values. With
                     ' gross 1000, VAT 160, withholding 30 and stamp 5, net is 805 here and 810
                     ' in the other branch.
-                    txtNetAmount.Text = Format(CDbl(frmDetails.txtGrossAmount.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text) - CDbl(txtStampDutyAmount.Text), Support.StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(txtGrossAmount.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text) - CDbl(txtStampDutyAmount.Text), Support.StringTable2.GetString(9062))
                 Else
-                    txtNetAmount.Text = Format(CDbl(frmDetails.txtGrossAmount.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text), Support.StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(txtGrossAmount.Text) - CDbl(txtVatAmount.Text) - CDbl(txtWithholdingAmount.Text), Support.StringTable2.GetString(9062))
                 End If
                 ' Payable is copied from the form, not derived from net, so the two can differ
                 ' on the printed receipt.
@@ -139,7 +143,8 @@ Partial Public Class arReceiptTaxA404
                 bShow = File.Exists(Support.DatabaseModule.MessageText & Support.RecordStore.Product.LogoFile)
                 If bShow Then
                     ' Image.FromFile keeps the file locked while the image is alive.
-                    picLogo.Image = Image.FromFile(Support.DatabaseModule.MessageText & Support.RecordStore.Product.LogoFile)
+                    If logoImage Is Nothing Then logoImage = Image.FromFile(Support.DatabaseModule.MessageText & Support.RecordStore.Product.LogoFile)
+                    picLogo.Image = logoImage
                     picLogo.Visible = Support.ResourceReader.ReadInt32(256676) <> 0
                 Else
                     picLogo.Visible = Support.ResourceReader.ReadInt32(256680) <> 0
@@ -153,7 +158,8 @@ Partial Public Class arReceiptTaxA404
             If bShow Then
                 bTest = File.Exists(Support.DatabaseModule.MessageText & Support.RecordStore.Product.StampFile)
                 If bTest Then
-                    picStamp.Image = Image.FromFile(Support.DatabaseModule.MessageText & Support.RecordStore.Product.StampFile)
+                    If stampImage Is Nothing Then stampImage = Image.FromFile(Support.DatabaseModule.MessageText & Support.RecordStore.Product.StampFile)
+                    picStamp.Image = stampImage
                     picStamp.Visible = Support.ResourceReader.ReadInt32(256688) <> 0
                 Else
                     picStamp.Visible = Support.ResourceReader.ReadInt32(256692) <> 0
@@ -170,7 +176,9 @@ Partial Public Class arReceiptTaxA404
                 bTest = If(Support.SlotHolder106.Invoke(Support.SelfHolder042.Invoke(Support.RecordStore.Product.HeaderText), "", Support.ResourceReader.ReadInt32(256700) <> 0) = Support.ResourceReader.ReadInt32(256704), 1, 0) = Support.ResourceReader.ReadInt32(256708)
                 If bTest Then
                     lblHeaderText.Text = Support.StringTable2.GetString(303845) & Support.RecordStore.Product.HeaderText & Support.StringTable2.GetString(24774)
+                    Dim oldHeaderTextFont As Font = lblHeaderText.Font
                     lblHeaderText.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256712))
+                    If oldHeaderTextFont IsNot Nothing Then oldHeaderTextFont.Dispose()
                 End If
             End If
 
@@ -180,7 +188,9 @@ Partial Public Class arReceiptTaxA404
                 ' Unlike the header, the footer has no content check. It is filled whenever
                 ' printing is on.
                 lblFooterText.Text = Support.StringTable2.GetString(303845) & Support.RecordStore.Product.FooterText & Support.StringTable2.GetString(24774)
+                Dim oldFooterTextFont As Font = lblFooterText.Font
                 lblFooterText.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256716))
+                If oldFooterTextFont IsNot Nothing Then oldFooterTextFont.Dispose()
             End If
 
             'Dates
@@ -191,13 +201,17 @@ Partial Public Class arReceiptTaxA404
                 bTest = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate)
                 If bTest Then
                     lblDateTop.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.dtpDate), Support.StringTable2.GetString(22572))
+                    Dim oldDateTopFont As Font = lblDateTop.Font
                     lblDateTop.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256720))
+                    If oldDateTopFont IsNot Nothing Then oldDateTopFont.Dispose()
                 End If
             End If
             bShow = Support.BoolConverter.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.chkPrintDate)
             If bShow Then
                 lblDateBottom.Text = Format(Support.InstanceHolder115.Invoke(Support.ReportContext.ActiveDocument.InvoiceDetail.dtpDate), Support.StringTable2.GetString(22572))
+                Dim oldDateBottomFont As Font = lblDateBottom.Font
                 lblDateBottom.Font = New Font(Support.StringTable2.GetString(295511), Support.ResourceReader.ReadSingle(256724))
+                If oldDateBottomFont IsNot Nothing Then oldDateBottomFont.Dispose()
             End If
             frmDetails = Support.InvoiceDetailFormHolder.Form
         End If
