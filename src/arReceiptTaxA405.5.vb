@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA405
     Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Top = CmToInch(ResourceReader.ReadSingle(260240))
-            .Margins.Bottom = ResourceReader.ReadSingle(260244)
+            .Margins.Bottom = CmToInch(ResourceReader.ReadSingle(260244))
             .Margins.Left = CmToInch(ResourceReader.ReadSingle(260248))
             .Margins.Right = CmToInch(ResourceReader.ReadSingle(260252))
             .Orientation = CType(ResourceReader.ReadInt32(260256), PageOrientation)
@@ -83,9 +83,9 @@ Partial Public Class arReceiptTaxA405
                 If frmInvoiceDetail.ChkMontoIva.Checked Then
                     Me.TxtMontoIvaProd.Text = Format(CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260320)).Value), StringTable2.GetString(9062))
                 Else
-                    ' This tax text is not passed through the format string; CStr gives the full
-                    ' computed value, which the next step reads back with CDbl.
-                    Me.TxtMontoIvaProd.Text = CStr(CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260324)).Value) * CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260328)).Value) / ResourceReader.ReadDouble(260332) * CDec(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260340)).Value))
+                    ' The computed tax is formatted like the stored one; the next step reads it
+                    ' back with CDbl.
+                    Me.TxtMontoIvaProd.Text = Format(CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260324)).Value) * CDbl(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260328)).Value) / ResourceReader.ReadDouble(260332) * CDec(.DgvDetalle.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(260340)).Value), StringTable2.GetString(9062))
                 End If
                 ' TxtMontoIvaProd must already be set by the branch above, because its text is
                 ' parsed back here. The row total is the cell value plus that tax, and the running
