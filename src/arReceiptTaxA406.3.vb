@@ -11,7 +11,7 @@ Partial Public Class arReceiptTaxA406
     Private Sub ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
         settings.Margins.Top = ActiveReport.CmToInch(Support.ResourceReader.ReadSingle(263872))
-        settings.Margins.Bottom = Support.ResourceReader.ReadSingle(263876)
+        settings.Margins.Bottom = ActiveReport.CmToInch(Support.ResourceReader.ReadSingle(263876))
         ' Stored values are centimetres; CmToInch converts them, e.g. 2.54 becomes 1.0 inch.
         settings.Margins.Left = ActiveReport.CmToInch(Support.ResourceReader.ReadSingle(263880))
         settings.Margins.Right = ActiveReport.CmToInch(Support.ResourceReader.ReadSingle(263884))
