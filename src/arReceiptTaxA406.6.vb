@@ -168,6 +168,7 @@ Partial Public Class arReceiptTaxA406
                 ' LogoImageHolder.LogoImage when that test fails too.
                 i = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If i Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(264300) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
