@@ -47,7 +47,7 @@ Partial Public Class arReceiptTaxA407
         ' ActiveReports measures page settings in inches, so the centimetre values from the table
         ' pass through CmToInch.
         oSetting.Margins.Top = DataDynamics.ActiveReports.ActiveReport.CmToInch(Support.ConstantTable.ReadSingle(267004))
-        oSetting.Margins.Bottom = Support.ConstantTable.ReadSingle(267008)
+        oSetting.Margins.Bottom = DataDynamics.ActiveReports.ActiveReport.CmToInch(Support.ConstantTable.ReadSingle(267008))
         oSetting.Margins.Left = DataDynamics.ActiveReports.ActiveReport.CmToInch(Support.ConstantTable.ReadSingle(267012))
         oSetting.Margins.Right = DataDynamics.ActiveReports.ActiveReport.CmToInch(Support.ConstantTable.ReadSingle(267016))
         oSetting.Orientation = CType(Support.ConstantTable.ReadInt32(267020), DataDynamics.ActiveReports.Document.PageOrientation)
