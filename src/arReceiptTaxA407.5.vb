@@ -50,8 +50,7 @@ Partial Public Class arReceiptTaxA407
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61895))
                 Case 1
                     TextSetter.Invoke(lblDocTitle, StringTable2.GetString(61924))
-                Case 2
-                Case 3
+                Case 2, 3
                     TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
                 Case 4
                     TextSetter.Invoke(lblDocTitle, SelfHolder042.Call(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtDocTitle)))
@@ -100,6 +99,7 @@ Partial Public Class arReceiptTaxA407
             Else
                 bCheck = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If bCheck Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ConstantTable.ReadInt32(267212) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
