@@ -150,6 +150,7 @@ Partial Public Class arReceiptTaxA408
                 ' LogoImageHolder.LogoImage.
                 blnFlag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If blnFlag Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ConstantTable.ReadInt32(270528) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
