@@ -12,7 +12,7 @@ Partial Public Class arReceiptTaxA409
     Private Sub SetupPage(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Top = CmToInch(ResourceReader.ReadSingle(273668))
-            .Margins.Bottom = ResourceReader.ReadSingle(273672)
+            .Margins.Bottom = CmToInch(ResourceReader.ReadSingle(273672))
             .Margins.Left = CmToInch(ResourceReader.ReadSingle(273676))
             .Margins.Right = CmToInch(ResourceReader.ReadSingle(273680))
             .Orientation = CType(ResourceReader.ReadInt32(273684), PageOrientation)
