@@ -42,15 +42,13 @@ Partial Public Class arReceiptTaxA409
             End Select
         Else
             ' In this branch most types print the text typed in txtDocumentType rather than a
-            ' fixed string. Only 0, 1 and 6 use fixed strings. Case 2 has no body, so it
-            ' leaves lblTitle unchanged.
+            ' fixed string. Only 0, 1 and 6 use fixed strings.
             Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.cboDocumentType) - ResourceReader.ReadInt32(273824)
                 Case 0
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61895))
                 Case 1
                     TextSetter.Invoke(lblTitle, StringTable2.GetString(61924))
-                Case 2
-                Case 3
+                Case 2, 3
                     TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
                 Case 4
                     TextSetter.Invoke(lblTitle, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDocumentType)))
@@ -98,6 +96,7 @@ Partial Public Class arReceiptTaxA409
             Else
                 flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If flag Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(273880) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
