@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA410
     Private Sub SetupPage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Top = CmToInch(ResourceReader.ReadSingle(277176))
-            .Margins.Bottom = ResourceReader.ReadSingle(277180)
+            .Margins.Bottom = CmToInch(ResourceReader.ReadSingle(277180))
             .Margins.Left = CmToInch(ResourceReader.ReadSingle(277184))
             .Margins.Right = CmToInch(ResourceReader.ReadSingle(277188))
             .Orientation = CType(ResourceReader.ReadInt32(277192), PageOrientation)
