@@ -7,7 +7,7 @@ Partial Public Class arReceiptTaxA5
     Private Sub HandleReportStart(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         With Me.PageSettings
             .Margins.Left = CmToInch(Support.ResourceReader.ReadSingle(280636))
-            .Margins.Right = Support.ResourceReader.ReadSingle(280640)
+            .Margins.Right = CmToInch(Support.ResourceReader.ReadSingle(280640))
             .Margins.Top = CmToInch(Support.ResourceReader.ReadSingle(280644))
             .Margins.Bottom = CmToInch(Support.ResourceReader.ReadSingle(280648))
 
