@@ -35,10 +35,13 @@ Public Class clsComboBoxData
                 .IntegralHeight = False
                 .MaxDropDownItems = 20
             End With
-            DatabaseModule.Reader.Close()
-            DatabaseModule.Connection.Close()
         Catch e As Exception
             Dim result As DialogResult = MessageBox.Show(e.Message)
+        Finally
+            If DatabaseModule.Reader IsNot Nothing AndAlso Not DatabaseModule.Reader.IsClosed Then
+                DatabaseModule.Reader.Close()
+            End If
+            DatabaseModule.Connection.Close()
         End Try
     End Sub
 
@@ -92,8 +95,9 @@ Public Class clsComboBoxData
                         End With
                     End Using
                 Catch e As Exception
-                    ' An insert error is only shown; the key worked out above is still returned.
+                    ' An insert error is shown and 0 is returned, as no entry was added.
                     Dim result As DialogResult = MessageBox.Show(e.Message)
+                    intPK = 0
                 End Try
             Else
                 intPK = intFound
