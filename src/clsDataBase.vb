@@ -230,7 +230,7 @@ Public Class clsDataBase
     Public Function PKControl(ByVal str As String, ByVal strTable As String, ByVal strFieldName As String, Optional ByVal strFieldPK As String = Nothing) As Integer
         ' Single quotes are stripped before both lookup and insert, so a name typed with an
         ' apostrophe is matched and stored without it.
-        str = str.Replace("'", "")
+        If str IsNot Nothing Then str = str.Replace("'", "")
         ' An empty name returns 0 without querying the database.
         If str = "" Or str Is Nothing Or IsDBNull(str) Then Return 0
         Dim ID As Integer
@@ -247,12 +247,13 @@ Public Class clsDataBase
         ID = CInt(cmdCheck.ExecuteScalar)
         cmdCheck.Parameters.Clear()
         If ID = 0 Then
-            sql = "Select " & strFieldPK & " From " & strTable
+            sql = "Select Max(" & strFieldPK & ") From " & strTable
             If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
             cmdCheck = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
             ' The new key is the scalar result plus one, e.g. 41 gives 42.
-            NewID = CInt(cmdCheck.ExecuteScalar + 1)
-            ' If the insert throws, the message is shown and NewID is still returned.
+            Dim maxPK As Object = cmdCheck.ExecuteScalar
+            NewID = If(maxPK Is Nothing OrElse IsDBNull(maxPK), 1, CInt(maxPK) + 1)
+            ' If the insert throws, the message is shown and 0 is returned.
             Try
                 Using con As New OleDb.OleDbCommand
                     con.Connection = DatabaseModule.Connection
@@ -267,6 +268,7 @@ Public Class clsDataBase
                 End Using
             Catch ex As Exception
                 Dim r As DialogResult = MessageBox.Show(ex.Message)
+                NewID = 0
             End Try
         Else
             NewID = ID
