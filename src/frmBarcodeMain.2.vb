@@ -130,12 +130,6 @@ Partial Public Class frmBarcodeMain
             DatabaseModule.Adapter = AdapterHolder.InvokeStatic(DatabaseModule.Command)
             InstanceHolder002.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
 
-            ' The adapter, command and connection are passed on after the fill. The loop below
-            ' reads only the DataSet in memory.
-            SlotHolder062.Invoke(DatabaseModule.Adapter)
-            SlotHolder062.Invoke(DatabaseModule.Command)
-            ColorTheme.Invoke(DatabaseModule.Connection)
-
             For Each row In CommentHolder.Invoke(WarehouseHolder.Invoke(ProtectedSelfHolder073.Invoke(DatabaseModule.DataSet), Support.ConstantTable.ReadInt32(4800)))
                 SlotHolder059.Invoke(suggestions, SelfHolder134.Invoke(SlotHolder122.Invoke(row, Support.ConstantTable.ReadInt32(4804))))
             Next
@@ -144,6 +138,12 @@ Partial Public Class frmBarcodeMain
             ' On any failure a message is shown and the form keeps running. Suggestions added
             ' before the failure stay in the list.
             SelfHolder112.InvokeStatic(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(4812), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(4816), MessageBoxIcon))
+        Finally
+            ' The adapter, command and connection are passed on once the load ends, whether or
+            ' not it succeeded. The loop above reads only the DataSet in memory.
+            If DatabaseModule.Adapter IsNot Nothing Then SlotHolder062.Invoke(DatabaseModule.Adapter)
+            If DatabaseModule.Command IsNot Nothing Then SlotHolder062.Invoke(DatabaseModule.Command)
+            ColorTheme.Invoke(DatabaseModule.Connection)
         End Try
     End Sub
 
