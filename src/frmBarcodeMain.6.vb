@@ -25,6 +25,7 @@ Partial Public Class frmBarcodeMain
         Holder49.Invoke(cmd, DatabaseModule.Connection)
         StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+        Try
         ' The row count is taken before the grid changes. It serves both as the index the new row
         ' is expected to land at and as the value stored in that row's first cell.
         rowCount = KestrelHolder.GetLimit(dgvMain)
@@ -75,6 +76,11 @@ Partial Public Class frmBarcodeMain
                 result = ResourceReader.ReadInt32(5248) <> 0
             End If
         End If
+        Catch
+            ReaderCloser.Invoke(DatabaseModule.Reader)
+            SlotHolder062.Invoke(cmd)
+            Throw
+        End Try
         ' Every path that does not return early ends here. The reader and command are released,
         ' and the scan box is cleared and refocused for the next code.
         ReaderCloser.Invoke(DatabaseModule.Reader)
