@@ -20,7 +20,11 @@ Partial Public Class frmBarcodeMain
        End With
        If SD.ShowDialog = Windows.Forms.DialogResult.OK Then
            Dim rs As DialogResult
-           WriteBarcodeFile(SD.FileName)
+           Try
+               WriteBarcodeFile(SD.FileName)
+           Catch
+               Exit Sub
+           End Try
            rs = MessageBox.Show(My.Resources.msg_FileExported)
        End If
    End Sub
@@ -46,9 +50,11 @@ Partial Public Class frmBarcodeMain
        Catch ex As Exception
            Dim rs As DialogResult
            rs = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+           Throw
+       Finally
+           ' The writer is closed in the Finally block, so the file is released even when writing fails.
+           sSave.Close()
        End Try
-       ' The writer is closed after the handler, so the file is released even when writing fails.
-       sSave.Close()
    End Sub
    Private Sub ImportBarcodeFile(ByVal fn As String)
        Dim Parser As Microsoft.VisualBasic.FileIO.TextFieldParser = My.Computer.FileSystem.OpenTextFieldParser(fn)
@@ -68,7 +74,7 @@ Partial Public Class frmBarcodeMain
                    If ColumnIndex = 4 Then
                        ' The fifth field is reformatted to two decimals, e.g. "3.5" becomes
                        ' "3.50". A non-numeric value raises an exception that the handler below
-                       ' does not catch.
+                       ' reports before moving to the next line.
                        cell.Value = Format(CDbl(ColumnItem), "0.00")
                    Else
                        cell.Value = ColumnItem
@@ -91,6 +97,9 @@ Partial Public Class frmBarcodeMain
                    End If
                End If
            Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
+               Dim rs As DialogResult
+               rs = MessageBox.Show(ex.Message)
+           Catch ex As InvalidCastException
                Dim rs As DialogResult
                rs = MessageBox.Show(ex.Message)
            End Try
