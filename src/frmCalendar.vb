@@ -13,7 +13,7 @@ Public Class frmCalendar
         Select Case e.KeyCode
             Case Keys.F11
                 OkButton_Click(sender, e)
-            ' F12 closes without running CloseButton_Click, so IsInitialized keeps the True set in
+            ' F12 closes without running CloseButton_Click, so IsInitialized keeps the False set in
             ' Load.
             Case Keys.F12
                 Me.Close()
@@ -21,7 +21,7 @@ Public Class frmCalendar
     End Sub
 
     Private Sub frmCalendar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        DatabaseModule.IsInitialized = True
+        DatabaseModule.IsInitialized = False
         ' Round-tripping through the short date string drops the time of day, giving today at
         ' midnight.
         BeginDatePicker.Value = Convert.ToDateTime(Now.ToShortDateString())
@@ -30,8 +30,8 @@ Public Class frmCalendar
     End Sub
 
     Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
-        DatabaseModule.StartTime = CDate(BeginDatePicker.Text)
-        DatabaseModule.EndTime = CDate(EndDatePicker.Text)
+        DatabaseModule.StartTime = BeginDatePicker.Value.Date
+        DatabaseModule.EndTime = EndDatePicker.Value.Date
         DatabaseModule.IsInitialized = True
         ' The result ends ShowDialog as a close does; Mono gives the caller's windows back their
         ' clicks only then, not when a shown dialog is just disposed or hidden.
