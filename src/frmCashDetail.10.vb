@@ -52,7 +52,9 @@ Partial Public Class frmCashDetail
             parts(ConstantTable.ReadInt32(11968)) = StringTable2.GetString(19186)
             parts(ConstantTable.ReadInt32(11972)) = periodText
             parts(ConstantTable.ReadInt32(11976)) = StringTable2.GetString(19362)
-            parts(ConstantTable.ReadInt32(11980)) = Formatter.Invoke(dayText, ConstantTable.ReadInt32(11984))
+            dayCount = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
+            If dayCount < ConstantTable.ReadInt32(11928) Then dayCount = dayCount + ConstantTable.ReadInt32(11932)
+            parts(ConstantTable.ReadInt32(11980)) = Formatter.Invoke(Formatter.Invoke(SelfHolder007.Invoke(dayCount), ConstantTable.ReadInt32(11936)), ConstantTable.ReadInt32(11984))
             parts(ConstantTable.ReadInt32(11988)) = StringTable2.GetString(19449)
             ' The query is joined from five pieces in a fixed order: fixed text, period, fixed
             ' text, day text, fixed text.
