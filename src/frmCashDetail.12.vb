@@ -58,7 +58,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12324)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12328)) = SelfHolder007.Invoke(RecordStore.Defaults.CompanyId)
                 parts(ResourceReader.ReadInt32(12332)) = StringTable2.GetString(22544)
-                parts(ResourceReader.ReadInt32(12336)) = Holder045.Invoke(txtDescription)
+                parts(ResourceReader.ReadInt32(12336)) = Replace(Holder045.Invoke(txtDescription), "'", "''")
                 parts(ResourceReader.ReadInt32(12340)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12344)) = SlotHolder009.Invoke(ExpiryMonitor.Invoke(PloverHolder.Invoke(dtpCashDate)))
                 parts(ResourceReader.ReadInt32(12348)) = StringTable2.GetString(22553)
@@ -92,13 +92,13 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12464)) = StringTable2.GetString(22553)
                 parts(ResourceReader.ReadInt32(12468)) = InstanceHolder048.Invoke(GetCheckBoxFlag(chkStatus))
                 parts(ResourceReader.ReadInt32(12472)) = StringTable2.GetString(22544)
-                parts(ResourceReader.ReadInt32(12476)) = SelfHolder042.Invoke(Holder045.Invoke(txtRemarks))
+                parts(ResourceReader.ReadInt32(12476)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtRemarks)), "'", "''")
                 parts(ResourceReader.ReadInt32(12480)) = StringTable2.GetString(22639)
                 parts(ResourceReader.ReadInt32(12484)) = SelfHolder007.Invoke(TabController.Invoke(_comboBoxData, cboCashier, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237)))
                 parts(ResourceReader.ReadInt32(12488)) = StringTable2.GetString(22676)
-                parts(ResourceReader.ReadInt32(12492)) = SelfHolder042.Invoke(Holder045.Invoke(txtNote1))
+                parts(ResourceReader.ReadInt32(12492)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtNote1)), "'", "''")
                 parts(ResourceReader.ReadInt32(12496)) = StringTable2.GetString(22544)
-                parts(ResourceReader.ReadInt32(12500)) = SelfHolder042.Invoke(Holder045.Invoke(txtNote2))
+                parts(ResourceReader.ReadInt32(12500)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtNote2)), "'", "''")
                 parts(ResourceReader.ReadInt32(12504)) = StringTable2.GetString(22683)
                 parts(ResourceReader.ReadInt32(12508)) = SharedHolder029.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12512)) = StringTable2.GetString(22676)
@@ -113,7 +113,7 @@ Partial Public Class frmCashDetail
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12540))
                 parts(ResourceReader.ReadInt32(12544)) = StringTable2.GetString(22730)
-                parts(ResourceReader.ReadInt32(12548)) = Holder045.Invoke(txtDescription)
+                parts(ResourceReader.ReadInt32(12548)) = Replace(Holder045.Invoke(txtDescription), "'", "''")
                 parts(ResourceReader.ReadInt32(12552)) = StringTable2.GetString(22805)
                 parts(ResourceReader.ReadInt32(12556)) = SlotHolder009.Invoke(ExpiryMonitor.Invoke(PloverHolder.Invoke(dtpCashDate)))
                 parts(ResourceReader.ReadInt32(12560)) = StringTable2.GetString(22842)
@@ -133,7 +133,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12616)) = StringTable2.GetString(23159)
                 parts(ResourceReader.ReadInt32(12620)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtClosingCash)))
                 parts(ResourceReader.ReadInt32(12624)) = StringTable2.GetString(23206)
-                parts(ResourceReader.ReadInt32(12628)) = SelfHolder007.Invoke(Holder48.Invoke(Holder045.Invoke(txtDifference)))
+                parts(ResourceReader.ReadInt32(12628)) = StaffRoster.Invoke(RowanHolder.Invoke(Holder045.Invoke(txtDifference)))
                 parts(ResourceReader.ReadInt32(12632)) = StringTable2.GetString(23237)
                 parts(ResourceReader.ReadInt32(12636)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtBalance)))
                 parts(ResourceReader.ReadInt32(12640)) = StringTable2.GetString(23270)
@@ -147,13 +147,13 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12676)) = StringTable2.GetString(23496)
                 parts(ResourceReader.ReadInt32(12680)) = InstanceHolder048.Invoke(GetCheckBoxFlag(chkStatus))
                 parts(ResourceReader.ReadInt32(12684)) = StringTable2.GetString(23573)
-                parts(ResourceReader.ReadInt32(12688)) = SelfHolder042.Invoke(Holder045.Invoke(txtRemarks))
+                parts(ResourceReader.ReadInt32(12688)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtRemarks)), "'", "''")
                 parts(ResourceReader.ReadInt32(12692)) = StringTable2.GetString(23602)
                 parts(ResourceReader.ReadInt32(12696)) = SelfHolder007.Invoke(TabController.Invoke(_comboBoxData, cboCashier, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237)))
                 parts(ResourceReader.ReadInt32(12700)) = StringTable2.GetString(23754)
-                parts(ResourceReader.ReadInt32(12704)) = SelfHolder042.Invoke(Holder045.Invoke(txtNote1))
+                parts(ResourceReader.ReadInt32(12704)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtNote1)), "'", "''")
                 parts(ResourceReader.ReadInt32(12708)) = StringTable2.GetString(23783)
-                parts(ResourceReader.ReadInt32(12712)) = SelfHolder042.Invoke(Holder045.Invoke(txtNote2))
+                parts(ResourceReader.ReadInt32(12712)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtNote2)), "'", "''")
                 parts(ResourceReader.ReadInt32(12716)) = StringTable2.GetString(23820)
                 parts(ResourceReader.ReadInt32(12720)) = SharedHolder029.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12724)) = StringTable2.GetString(24034)
@@ -206,25 +206,25 @@ Partial Public Class frmCashDetail
                     DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(
                     DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(
                         DayHolder.Invoke(DayHolder.Invoke(DayHolder.Invoke(StringTable2.GetString(24496), SlotHolder009.Invoke(_savedId)), StringTable2.GetString(24762)), StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12824)))),
+                        Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12824))) & "", "'", "''")),
                         StringTable2.GetString(24767)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12828)))),
+                        Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12828))) & "", "'", "''")),
                         StringTable2.GetString(24767)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12832)))),
+                        Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12832))) & "", "'", "''")),
                         StringTable2.GetString(24767)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12836)))),
+                        Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12836))) & "", "'", "''")),
                         StringTable2.GetString(24762)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12840)))),
+                        Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12840))) & "", "'", "''")),
                         StringTable2.GetString(24762)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12844)))),
+                        Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12844))) & "", "'", "''")),
                         StringTable2.GetString(24762)),
                         StringTable2.GetString(232)),
-                        CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12848)))),
+                        Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12848))) & "", "'", "''")),
                         StringTable2.GetString(232)),
                         StringTable2.GetString(24774)))
                 ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
@@ -248,6 +248,7 @@ Partial Public Class frmCashDetail
             _hasPendingChanges = ResourceReader.ReadInt32(12912) <> 0
             ValueAssigner.Invoke(txtDescription, "")
         Catch ex As Exception
+            If DatabaseModule.Reader IsNot Nothing AndAlso Not DatabaseModule.Reader.IsClosed Then ReaderCloser.Invoke(DatabaseModule.Reader)
             SelfHolder112.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(12916), MessageBoxButtons), CType(ResourceReader.ReadInt32(12920), MessageBoxIcon))
         End Try
     End Sub
