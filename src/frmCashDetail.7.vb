@@ -123,10 +123,10 @@ Partial Public Class frmCashDetail
                 ' Always overwritten on the next line.
                 dVatFactor = ResourceReader.ReadDouble(11348)
                 dVatFactor = RowanHolder.c72cbf1a803d71a5272c24c821f5a33bc(Holder045.ca84f3509920f3e161260dfef03aade3a(txtVatPercent)) / ResourceReader.ReadDouble(11356)
-                ' Unlike the other modes, this one bases VAT on the gross box, which was filled
-                ' from dGrossTotal before any line discount, minus the cash discount. The gross
-                ' box must be filled before this line reads it.
-                SlotHolder075.ca84f3509920f3e161260dfef03aade3a(txtVatAmount, SlotHolder026.c72cbf1a803d71a5272c24c821f5a33bc((DoubleConverter.c72cbf1a803d71a5272c24c821f5a33bc(Holder045.ca84f3509920f3e161260dfef03aade3a(txtGrossAmount)) - DoubleConverter.c72cbf1a803d71a5272c24c821f5a33bc(Holder045.ca84f3509920f3e161260dfef03aade3a(txtCashDiscountAmount))) * dVatFactor, StringTable2.GetString(9062)))
+                ' Like the other modes, this one bases VAT on dNetPayableAmount, the sum after
+                ' line discounts, minus the cash discount. The cash discount box must be filled
+                ' before this line reads it.
+                SlotHolder075.ca84f3509920f3e161260dfef03aade3a(txtVatAmount, SlotHolder026.c72cbf1a803d71a5272c24c821f5a33bc((dNetPayableAmount - DoubleConverter.c72cbf1a803d71a5272c24c821f5a33bc(Holder045.ca84f3509920f3e161260dfef03aade3a(txtCashDiscountAmount))) * dVatFactor, StringTable2.GetString(9062)))
                 ' Rewrites the gross with the same dGrossTotal shown earlier, so the displayed
                 ' gross is unchanged by the VAT step.
                 SlotHolder075.ca84f3509920f3e161260dfef03aade3a(txtGrossAmount, SlotHolder026.c72cbf1a803d71a5272c24c821f5a33bc(dGrossTotal, StringTable2.GetString(9062)))
