@@ -94,10 +94,13 @@ Partial Public Class frmCashDetail
                 DatabaseModule.Command = New OleDbCommand("", DatabaseModule.Connection)
             End If
             DatabaseModule.Adapter = New OleDbDataAdapter(DatabaseModule.Command)
-            DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
-            DatabaseModule.Adapter.Dispose()
-            DatabaseModule.Command.Dispose()
-            DatabaseModule.Connection.Close()
+            Try
+                DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
+            Finally
+                DatabaseModule.Adapter.Dispose()
+                DatabaseModule.Command.Dispose()
+                DatabaseModule.Connection.Close()
+            End Try
             ' Only the first column is used; a null value throws, and rows added before it stay in
             ' the list.
             For Each dr In DatabaseModule.DataSet.Tables(0).Rows
@@ -110,7 +113,7 @@ Partial Public Class frmCashDetail
 
     Private Sub LoadRecordFromDatabase()
         DatabaseModule.SqlText = ""
-        Dim dbr As OleDb.OleDbDataReader
+        Dim dbr As OleDb.OleDbDataReader = Nothing
         Try
             DatabaseModule.Command = New OleDbCommand
             If DatabaseModule.Connection.State = ConnectionState.Closed Then
@@ -124,10 +127,11 @@ Partial Public Class frmCashDetail
                 txtAccount.Text = CStr(dbr(""))
                 txtAccount.Tag = CLng(CStr(dbr("")))
             End While
-            dbr.Close()
-            DatabaseModule.Command.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If dbr IsNot Nothing Then dbr.Close()
+            DatabaseModule.Command.Dispose()
         End Try
     End Sub
 
