@@ -52,7 +52,7 @@ Partial Public Class frmCashMain
             DatabaseModule.Command.Parameters.AddWithValue("@EndTime", StringDateHelpers.FormatDateLong(DatabaseModule.EndTime))
         End If
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
-
+        Try
         recordCount = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -72,9 +72,10 @@ Partial Public Class frmCashMain
             ' Every row read is counted, so the label shows how many orders were loaded.
             recordCount = recordCount + 1
         End While
-
+        Finally
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         txtSearch.Text = ""
         txtSearch.Focus()
@@ -130,16 +131,19 @@ Partial Public Class frmCashMain
                     Exit Sub
                 End If
 
-                ' The flags are reset only when ShowCashDetail returns normally. Any exception is
-                ' swallowed by the empty Catch.
+                ' The flags are reset whether or not ShowCashDetail returns normally, and any
+                ' exception is shown.
                 DatabaseModule.IsDataLoaded = False
                 DatabaseModule.IsLocked = True
 
-                ShowCashDetail()
-
-                DatabaseModule.IsDataLoaded = True
-                DatabaseModule.IsLocked = False
+                Try
+                    ShowCashDetail()
+                Finally
+                    DatabaseModule.IsDataLoaded = True
+                    DatabaseModule.IsLocked = False
+                End Try
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
