@@ -44,7 +44,8 @@ Partial Public Class frmCashMain
             ' untouched, and neither the closing grid call nor the failure report runs.
             If Holder23.Apply(SelfHolder134.Invoke(CriteriaBuilder.Invoke(CashGridView, ProtectedSelfHolder041.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
             rowHandle = liste(idx)
-            If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) = ResourceReader.ReadInt32(16380) Then recordId = ExpiryMonitor.Apply(Holder067.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
+            If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) <> ResourceReader.ReadInt32(16380) Then Continue For
+            recordId = ExpiryMonitor.Apply(Holder067.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
             sql = InstanceHolder095.Apply(StringTable2.GetString(34316), SlotHolder009.Apply(recordId), StringTable2.GetString(34710))
             If ProtectedSelfHolder081.Invoke(_dataBase, sql) = ResourceReader.ReadInt32(16384) Then
                 DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(32243), SlotHolder009.Apply(recordId))
