@@ -50,6 +50,7 @@ Partial Public Class frmCashMain
                 .Columns(7).DisplayFormat.FormatType = FormatType.Custom
                 .Columns(7).DisplayFormat.FormatString = "dd/MM/yyyy"
                 .Columns(8).Caption = "Gross Amount"
+                .Columns(8).DisplayFormat.FormatType = FormatType.Numeric
                 .Columns(8).DisplayFormat.FormatString = "#,##0.00"
                 .Columns(9).Caption = "Tax Amount"
                 .Columns(10).Caption = "Net Amount"
