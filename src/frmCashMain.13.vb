@@ -21,7 +21,7 @@ Partial Public Class frmCashMain
     Inherits System.Windows.Forms.Form
 
     Private Sub txtCashQTY1_PreviewKeyDown(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs)
-        If e.KeyCode = CType(Keys.Shift + Keys.Down, Keys) Then
+        If e.KeyData = (Keys.Shift Or Keys.Down) Then
             ' Marking the arrow as an input key stops the form from using it for its own focus
             ' navigation, so only the Focus call below moves the cursor.
             e.IsInputKey = True
@@ -32,7 +32,7 @@ Partial Public Class frmCashMain
     ''' Mirrors the first quantity box; both must send the cursor to the same total amount box.
     ''' </summary>
     Private Sub txtCashQTY2_PreviewKeyDown(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs)
-        If e.KeyCode = CType(Keys.Shift + Keys.Down, Keys) Then
+        If e.KeyData = (Keys.Shift Or Keys.Down) Then
             e.IsInputKey = True
             Call txtTotalAmount.Focus()
         End If
