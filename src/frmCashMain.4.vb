@@ -27,6 +27,7 @@ Partial Class frmCashMain
         If DatabaseModule.Connection.State = Support.ConstantTable.ReadInt32(15252) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         Cur_Row = Support.ConstantTable.ReadInt32(15256)
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -37,8 +38,10 @@ Partial Class frmCashMain
             End If
             Cur_Row += Support.ConstantTable.ReadInt32(15300)
         End While
+        Finally
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
         txtSearch.Text = ""
         txtSearch.Focus()
         ' Cur_Row counts the rows read, so the label shows how many records were loaded.
