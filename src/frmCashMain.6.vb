@@ -118,10 +118,14 @@ Partial Public Class frmCashMain
                 ' right after it returns.
                 DatabaseModule.IsDataLoaded = ResourceReader.ReadInt32(15592) <> 0
                 DatabaseModule.IsLocked = ResourceReader.ReadInt32(15596) <> 0
-                ShowCashDetail()
-                DatabaseModule.IsDataLoaded = ResourceReader.ReadInt32(15600) <> 0
-                DatabaseModule.IsLocked = ResourceReader.ReadInt32(15604) <> 0
+                Try
+                    ShowCashDetail()
+                Finally
+                    DatabaseModule.IsDataLoaded = ResourceReader.ReadInt32(15600) <> 0
+                    DatabaseModule.IsLocked = ResourceReader.ReadInt32(15604) <> 0
+                End Try
             Catch ex As Exception
+                RoomHolder.InvokeStatic(DayHolder.InvokeStatic(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15564), ResourceReader.ReadInt32(15568))
             End Try
         End If
     End Sub
