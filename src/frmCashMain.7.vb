@@ -91,9 +91,10 @@ Partial Public Class frmCashMain
                         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(Cmm)
 
                         ' Each row gives one update statement, run through _dataBase while the
-                        ' reader is still open. An exception in any row skips the remaining rows,
-                        ' the reader close and the status refresh, and goes straight to the
+                        ' reader is still open. An exception in any row skips the remaining rows
+                        ' and the status refresh, closes the reader, and goes on to the
                         ' handler.
+                        Try
                         While InstanceHolder109.Invoke(DatabaseModule.Reader)
                             sNewCmm = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(15756))
                             sNewCmm(ResourceReader.ReadInt32(15760)) = StringTable2.GetString(32342)
@@ -107,8 +108,10 @@ Partial Public Class frmCashMain
                             Dim bExecuted As Boolean = ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
                         End While
 
+                        Finally
                         ' The reader must be closed before the closing statements below run.
                         ReaderCloser.Invoke(DatabaseModule.Reader)
+                        End Try
                         sQuery = DayHolder.Run(StringTable2.GetString(32478), SlotHolder009.Run(nSqlId))
                         bFlag = ZincHolder.Invoke(_dataBase, sQuery)
                         ' The second statement and the completion prompt run only if the first
