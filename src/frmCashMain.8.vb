@@ -27,7 +27,7 @@ Partial Public Class frmCashMain
         If F = 0 Then
             DatabaseModule.SqlText = "SELECT DISTINCT tblSales.ItemID AS 'Product ID', ItemNameTamil AS 'Product Name', tblSales.Particulars AS 'Particular', SUM(tblSales.PackedQuantity) AS 'Packed Quantity' "
         Else
-            DatabaseModule.SqlText = "SELECT DISTINCT tblSales.ItemID AS 'Product ID', ItemNameTamil AS 'Product Name', tblSales.Particulars AS 'Particular', SUM(tblSales.PackedQuantity) AS 'Packed Quantity' "
+            DatabaseModule.SqlText = "SELECT tblSales.Particulars AS 'Particular', SUM(tblSales.PackedQuantity) AS 'Packed Quantity' "
         End If
         DatabaseModule.SqlText += " FROM tblSales,tblItemMaster WHERE tblSales.ItemID=tblItemMaster.ItemID AND tblSales.Pack=" & KeyFields.PackKey & " AND (tblSales.Status='Save' OR tblSales.Status='BillPack')"
         ' CLng throws if the bill number Tag is empty or not numeric, so the Tag must be set
@@ -38,7 +38,7 @@ Partial Public Class frmCashMain
         Else
             DatabaseModule.SqlText += " GROUP BY tblSales.Particulars "
         End If
-        DatabaseModule.SqlText += " ORDER BY tblSales.ItemID "
+        DatabaseModule.SqlText += If(F = 0, " ORDER BY tblSales.ItemID ", " ORDER BY tblSales.Particulars ")
         _cashTable = ExecSQLReturnDT(DatabaseModule.SqlText)
         Return _cashTable
     End Function
