@@ -42,7 +42,8 @@ Partial Public Class frmCashMain
                         RepViewer.ExportToXlsx(saveXLS.FileName)
                     End If
 
-                    Process.Start(saveXLS.FileName)
+                    Using Process.Start(saveXLS.FileName)
+                    End Using
             End Select
 
         Catch ex As Exception
@@ -78,13 +79,21 @@ Partial Public Class frmCashMain
                 Dim prtsys As New DevExpress.XtraPrinting.PrintingSystem
                 Dim link As New DevExpress.XtraPrinting.PrintableComponentLink(prtsys)
 
-                link.Component = RepViewer
+                Try
+                    link.Component = RepViewer
 
-                ' The document must be built before ExportToPdf, or there is nothing to export.
-                link.CreateDocument()
-                link.PrintingSystemBase.ExportToPdf(savePDF.FileName)
+                    ' The document must be built before ExportToPdf, or there is nothing to export.
+                    link.CreateDocument()
+                    link.PrintingSystemBase.ExportToPdf(savePDF.FileName)
 
-                Process.Start(savePDF.FileName)
+                    Using Process.Start(savePDF.FileName)
+                    End Using
+                Catch ex As Exception
+                    MessageBox.Show(ex.ToString, StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Finally
+                    link.Dispose()
+                    prtsys.Dispose()
+                End Try
         End Select
 
         btnSaveSXLS.Enabled = True
