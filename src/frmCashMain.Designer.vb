@@ -417,7 +417,7 @@ Partial Class frmCashMain
         '
         Me.dtp_ToDate.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.dtp_ToDate.Location = New System.Drawing.Point(230, 20)
+        Me.dtp_ToDate.Location = New System.Drawing.Point(161, 53)
         Me.dtp_ToDate.Name = "dtp_ToDate"
         Me.dtp_ToDate.Size = New System.Drawing.Size(144, 25)
         Me.dtp_ToDate.TabIndex = 10003
@@ -428,7 +428,7 @@ Partial Class frmCashMain
         Me.lbToDate.AutoSize = True
         Me.lbToDate.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbToDate.ForeColor = System.Drawing.Color.Black
-        Me.lbToDate.Location = New System.Drawing.Point(135, 21)
+        Me.lbToDate.Location = New System.Drawing.Point(66, 57)
         Me.lbToDate.Name = "lbToDate"
         Me.lbToDate.Size = New System.Drawing.Size(90, 23)
         Me.lbToDate.TabIndex = 10002
