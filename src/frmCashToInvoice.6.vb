@@ -70,7 +70,8 @@ Partial Public Class frmCashToInvoice
                 Splits.ExportToXlsx(sfd.FileName)
             End If
             ' Opens the exported file in whatever program Windows links to its extension.
-            Dim exportProcess As Process = Process.Start(sfd.FileName)
+            Using exportProcess As Process = Process.Start(sfd.FileName)
+            End Using
         End If
     End Sub
 
