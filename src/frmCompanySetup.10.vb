@@ -174,10 +174,11 @@ Partial Public Class frmCompanySetup
                 Dim dimensionResult As DialogResult = Support.SelfHolder112.Run(Support.SharedHolder031.Run(messageParts), Support.StringTable2.GetString(3923),
                                                                                 CType(Support.ResourceReader.ReadInt32(31912), MessageBoxButtons),
                                                                                 CType(Support.ResourceReader.ReadInt32(31916), MessageBoxIcon))
+                logoImage.Dispose()
                 _imagePath = _previousImagePath
                 Exit Sub
             End If
-            Support.ControlLookup.Invoke(Me.picLogo, Support.SelfHolder013.Run(_imagePath))
+            Support.ControlLookup.Invoke(Me.picLogo, logoImage)
         End If
     End Sub
 
