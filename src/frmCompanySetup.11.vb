@@ -48,12 +48,12 @@ Partial Public Class frmCompanySetup
         End With
 
         If FD.ShowDialog = Windows.Forms.DialogResult.OK Then
-            _primaryLogoText = FD.FileName
-
             If StringDateHelpers.IsValidImageFile(FD.FileName) = False Then
                 MessageBox.Show(StringTable2.GetString(63042), StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
+
+            _primaryLogoText = FD.FileName
 
             Dim LogoFile As FileInfo = New FileInfo(_primaryLogoText)
 
@@ -74,8 +74,10 @@ Partial Public Class frmCompanySetup
             If LogoImage.Width > ImageWidLimit And LogoImage.Height > ImageHeiLimit Then
                 MessageBox.Show(StringTable2.GetString(63292) & Format(LogoImage.Width, StringTable2.GetString(63210)) & StringTable2.GetString(63353) & Format(LogoImage.Height, StringTable2.GetString(63210)) & StringTable2.GetString(63497), GF3689, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 _primaryLogoText = _savedFilePath
+                LogoImage.Dispose()
                 Exit Sub
             End If
+            LogoImage.Dispose()
 
             ' The preview is set only after the type, size and dimension checks all pass.
             PictureBox1.Image = Image.FromFile(_primaryLogoText)
@@ -116,8 +118,10 @@ Partial Public Class frmCompanySetup
             If LogoImage.Width > ImageWidLimit And LogoImage.Height > ImageHeiLimit Then
                 MessageBox.Show(StringTable2.GetString(63292) & Format(LogoImage.Width, StringTable2.GetString(63210)) & StringTable2.GetString(63353) & Format(LogoImage.Height, StringTable2.GetString(63210)) & StringTable2.GetString(63497), GF3689, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 _secondaryLogoText = _savedLogoPath
+                LogoImage.Dispose()
                 Exit Sub
             End If
+            LogoImage.Dispose()
 
             PictureBox2.Image = Image.FromFile(_secondaryLogoText)
         End If
