@@ -41,9 +41,11 @@ Partial Public Class frmCompanySetup
             img = Image.FromFile(_logoFilePath)
             If img.Width > ResourceReader.ReadInt32(32724) And img.Height > ResourceReader.ReadInt32(32728) Then
                 Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63292) & (img.Width & StringTable2.GetString(63210)) & StringTable2.GetString(63353) & (img.Height & StringTable2.GetString(63210)) & StringTable2.GetString(63497), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(32756), MessageBoxButtons), CType(ResourceReader.ReadInt32(32760), MessageBoxIcon))
+                img.Dispose()
                 _logoFilePath = _emptyLogoPath
                 Exit Sub
             End If
+            img.Dispose()
             picLogo.Image = Image.FromFile(_logoFilePath)
         End If
     End Sub
@@ -79,11 +81,11 @@ Partial Public Class frmCompanySetup
             .RestoreDirectory = ResourceReader.ReadInt32(32768) <> 0
         End With
         If open.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            _signatureFilePath = open.FileName
             If StringDateHelpers.IsValidImageFile(open.FileName) = False Then
                 Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63042), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(32780), MessageBoxButtons), CType(ResourceReader.ReadInt32(32784), MessageBoxIcon))
                 Exit Sub
             End If
+            _signatureFilePath = open.FileName
             imgSize = New FileInfo(_signatureFilePath)
             ' Same 200 KB limit as the logo, computed as a Double.
             If imgSize.Length / 1024 > 200 Then
@@ -94,9 +96,11 @@ Partial Public Class frmCompanySetup
             img = Image.FromFile(_signatureFilePath)
             If img.Width > ResourceReader.ReadInt32(32820) And img.Height > ResourceReader.ReadInt32(32824) Then
                 Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63292) & (img.Width & StringTable2.GetString(63210)) & StringTable2.GetString(63353) & (img.Height & StringTable2.GetString(63210)) & StringTable2.GetString(63497), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(32852), MessageBoxButtons), CType(ResourceReader.ReadInt32(32856), MessageBoxIcon))
+                img.Dispose()
                 _signatureFilePath = _emptySignaturePath
                 Exit Sub
             End If
+            img.Dispose()
             picSignature.Image = Image.FromFile(_signatureFilePath)
         End If
     End Sub
