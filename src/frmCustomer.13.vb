@@ -68,27 +68,33 @@ Partial Public Class frmCustomer
         If grvCUFM.RowCount = 0 Then
         Else
             picSearchCUFM.Visible = False
-            Dim dlgSave As New SaveFileDialog
-            With dlgSave
-                .Filter = "PDF (*.pdf)|*.pdf"
-                .Title = ""
-                .DefaultExt = ""
-                .FileName = StringDateHelpers.NormalizeText(DateString)
-                .AddExtension = True
-            End With
-            If dlgSave.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                ' With AutoWidth off, columns keep their grid widths instead of being squeezed to
-                ' the page width.
-                grvCUFM.OptionsPrint.AutoWidth = False
-                Dim dlgSet As New PrintingSystem
-                Dim CpLink As New PrintableComponentLink(dlgSet)
-                CpLink.Component = gcCUFM
-                ' The document must be built before it can be exported.
-                CpLink.CreateDocument()
-                CpLink.PrintingSystem.ExportToPdf(dlgSave.FileName)
-                Dim App As Process = Process.Start(dlgSave.FileName)
-            End If
-            picSearchCUFM.Visible = True
+            Try
+                Using dlgSave As New SaveFileDialog
+                    With dlgSave
+                        .Filter = "PDF (*.pdf)|*.pdf"
+                        .Title = ""
+                        .DefaultExt = ""
+                        .FileName = StringDateHelpers.NormalizeText(DateString)
+                        .AddExtension = True
+                    End With
+                    If dlgSave.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                        ' With AutoWidth off, columns keep their grid widths instead of being
+                        ' squeezed to the page width.
+                        grvCUFM.OptionsPrint.AutoWidth = False
+                        Using dlgSet As New PrintingSystem
+                            Using CpLink As New PrintableComponentLink(dlgSet)
+                                CpLink.Component = gcCUFM
+                                ' The document must be built before it can be exported.
+                                CpLink.CreateDocument()
+                                CpLink.PrintingSystem.ExportToPdf(dlgSave.FileName)
+                                Dim App As Process = Process.Start(dlgSave.FileName)
+                            End Using
+                        End Using
+                    End If
+                End Using
+            Finally
+                picSearchCUFM.Visible = True
+            End Try
         End If
     End Sub
     '----------------------------------------------------------------------------------------------------
