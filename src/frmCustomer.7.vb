@@ -35,7 +35,7 @@ Partial Public Class frmCustomer
                 DatabaseModule.SqlText = DatabaseModule.SqlText & " AND Customer.customerid=" & CStr(PID) & StringTable2.GetString(66986)
             End If
         Else
-            DatabaseModule.SqlText = DatabaseModule.SqlText & ",Product.ProductID"
+            DatabaseModule.SqlText = DatabaseModule.SqlText & " ORDER BY Product.ProductID"
         End If
         _customerTable = New DataTable()
         _customerTable.Columns.Add(StringTable2.GetString(14184), GetType(Integer))
