@@ -61,8 +61,8 @@ Partial Public Class frmEmployee
             ' The commands are disabled so a second export cannot start while this one runs.
             pnlCommands.Enabled = False
             Dim _sFileName As New SaveFileDialog()
-            Dim printableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
-            Dim ps As DevExpress.XtraPrinting.PrintingSystem
+            Dim printableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink = Nothing
+            Dim ps As DevExpress.XtraPrinting.PrintingSystem = Nothing
 
             With _sFileName
                 .Filter = "PDF Files|*.pdf"
@@ -72,17 +72,24 @@ Partial Public Class frmEmployee
                 .RestoreDirectory = True
             End With
 
-            If _sFileName.ShowDialog() = DialogResult.OK Then ' If you opened the dialog and hit OK than continue
-                ' Columns keep their own widths instead of being squeezed to fit the page.
-                gvEmployee.OptionsPrint.AutoWidth = False
-                ps = New DevExpress.XtraPrinting.PrintingSystem() ' create the pdf engine
-                printableComponentLink1 = New DevExpress.XtraPrinting.PrintableComponentLink(ps) ' attach it to the link
-                printableComponentLink1.Component = grdEmployee ' add the GridControl whose layout will be exported
-                ' The document must be built before ExportToPdf, or there is nothing to write.
-                printableComponentLink1.CreateDocument()
-                printableComponentLink1.PrintingSystem.ExportToPdf(_sFileName.FileName) 'export to pdf
-                Dim proc As System.Diagnostics.Process = System.Diagnostics.Process.Start(_sFileName.FileName)  ' Open the file after exported
-            End If
+            Try
+                If _sFileName.ShowDialog() = DialogResult.OK Then ' If you opened the dialog and hit OK than continue
+                    ' Columns keep their own widths instead of being squeezed to fit the page.
+                    gvEmployee.OptionsPrint.AutoWidth = False
+                    ps = New DevExpress.XtraPrinting.PrintingSystem() ' create the pdf engine
+                    printableComponentLink1 = New DevExpress.XtraPrinting.PrintableComponentLink(ps) ' attach it to the link
+                    printableComponentLink1.Component = grdEmployee ' add the GridControl whose layout will be exported
+                    ' The document must be built before ExportToPdf, or there is nothing to write.
+                    printableComponentLink1.CreateDocument()
+                    printableComponentLink1.PrintingSystem.ExportToPdf(_sFileName.FileName) 'export to pdf
+                    Dim proc As System.Diagnostics.Process = System.Diagnostics.Process.Start(_sFileName.FileName)  ' Open the file after exported
+                End If
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, gProjName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+                If printableComponentLink1 IsNot Nothing Then printableComponentLink1.Dispose()
+                If ps IsNot Nothing Then ps.Dispose()
+            End Try
             pnlCommands.Enabled = True
         End If
 
