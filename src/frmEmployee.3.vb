@@ -30,16 +30,19 @@ Partial Public Class frmEmployee
         _employeeTable.Columns.Add(StringTable2.GetString(77608), GetType(String))
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
-        DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
-        count = 0
-        While DatabaseModule.Reader.Read()
-            If DatabaseModule.Reader.HasRows Then
-                _employeeTable.Rows.Add(DatabaseModule.Reader(StringTable2.GetString(11660)), DatabaseModule.Reader(StringTable2.GetString(77712)), DatabaseModule.Reader(StringTable2.GetString(11681)), DatabaseModule.Reader(StringTable2.GetString(77570)), DatabaseModule.Reader(StringTable2.GetString(77595)), DatabaseModule.Reader(StringTable2.GetString(77608)))
-            End If
-            count += 1
-        End While
-        DatabaseModule.Reader.Close()
-        DatabaseModule.Command.Dispose()
+        Try
+            DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+            count = 0
+            While DatabaseModule.Reader.Read()
+                If DatabaseModule.Reader.HasRows Then
+                    _employeeTable.Rows.Add(DatabaseModule.Reader(StringTable2.GetString(11660)), DatabaseModule.Reader(StringTable2.GetString(77712)), DatabaseModule.Reader(StringTable2.GetString(11681)), DatabaseModule.Reader(StringTable2.GetString(77570)), DatabaseModule.Reader(StringTable2.GetString(77595)), DatabaseModule.Reader(StringTable2.GetString(77608)))
+                End If
+                count += 1
+            End While
+        Finally
+            If DatabaseModule.Reader IsNot Nothing AndAlso Not DatabaseModule.Reader.IsClosed Then DatabaseModule.Reader.Close()
+            DatabaseModule.Command.Dispose()
+        End Try
         txtSearch.Text = ""
         txtSearch.Focus()
         lblCount.Text = StringTable2.GetString(29531) & CStr(count) & StringTable2.GetString(29550)
