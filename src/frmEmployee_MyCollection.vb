@@ -40,6 +40,7 @@ Partial Public Class frmEmployee
         If CInt(DatabaseModule.Connection.State) = ConstantTable.ReadInt32(43080) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         RecordCount = ConstantTable.ReadInt32(43084)
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -52,8 +53,10 @@ Partial Public Class frmEmployee
             End If
             RecordCount += ConstantTable.ReadInt32(43112)
         End While
-        DatabaseModule.Reader.Close()
-        DatabaseModule.Command.Dispose()
+        Finally
+            DatabaseModule.Reader.Close()
+            DatabaseModule.Command.Dispose()
+        End Try
 
         txtSearch.Text = ""
         txtSearch.Focus()
