@@ -27,6 +27,7 @@ Partial Public Class frmInvBillDetail
         Holder49.Invoke(l_cmdCommand, DatabaseModule.Connection)
         StatusBarHolder.Invoke(l_cmdCommand, DatabaseModule.SqlText)
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(l_cmdCommand)
+        Try
         l_lngRowIndex = KestrelHolder.Invoke(dgvBillDetail)
         InstanceHolder109.Invoke(DatabaseModule.Reader)
         If RavenHolder.Invoke(DatabaseModule.Reader) Then
@@ -42,8 +43,6 @@ Partial Public Class frmInvBillDetail
             If If(l_blnFound, 1, 0) = ResourceReader.ReadInt32(49760) Then
                 If AppFlags.IsQuietMode AndAlso If(KestrelHolder.Invoke(dgvBillDetail) < ResourceReader.ReadInt32(49764), 1, 0) = ResourceReader.ReadInt32(49768) Then
                     SelfHolder112.Execute(StringTable2.GetString(92373), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(49772), MessageBoxButtons), CType(ResourceReader.ReadInt32(49776), MessageBoxIcon))
-                    ReaderCloser.Invoke(DatabaseModule.Reader)
-                    SlotHolder062.Invoke(l_cmdCommand)
                     Holder114.Invoke(txtItemCode)
                     Holder043.Invoke(txtItemCode)
                     SaveBillDetail = ResourceReader.ReadInt32(49780) <> 0
@@ -69,8 +68,10 @@ Partial Public Class frmInvBillDetail
             SaveBillDetail = ResourceReader.ReadInt32(49832) <> 0
         End If
         '------------------------------------------
-        ReaderCloser.Invoke(DatabaseModule.Reader)
-        SlotHolder062.Invoke(l_cmdCommand)
+        Finally
+            ReaderCloser.Invoke(DatabaseModule.Reader)
+            SlotHolder062.Invoke(l_cmdCommand)
+        End Try
         SlotHolder075.Invoke(txtItemCode, "")
         Holder043.Invoke(txtItemCode)
     End Function
