@@ -42,10 +42,11 @@ Partial Public Class frmInvBillDetail
                     Dim DDCopy As arInvBillA4
                     DDCopy = New arInvBillA4
                     DDCopy.Run()
-                    ' The copy's first page goes in at index 1, right after the original's first
-                    ' page. With one-page reports the preview is original then copy. With a
-                    ' two-page original, the copy's page lands between its pages.
-                    DDOriginal.Document.Pages.Insert(1, DDCopy.Document.Pages(0))
+                    ' Every page of the copy is appended after the original's last page, so the
+                    ' preview shows the whole original followed by the whole copy.
+                    For i As Integer = 0 To DDCopy.Document.Pages.Count - 1
+                        DDOriginal.Document.Pages.Add(DDCopy.Document.Pages(i))
+                    Next
                     arvBill.Document = DDOriginal.Document
                     arvBill.ReportViewer.Zoom = 1.0F
                 End If
