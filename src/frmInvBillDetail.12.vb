@@ -57,6 +57,7 @@ Partial Public Class frmInvBillDetail
                 End With
                 ' CDate throws if the current cell holds a value that cannot be converted to a
                 ' date, so the picker only opens over cells already holding one.
+                If Not IsDate(grvInvBillDet.CurrentCell.Value) Then Exit Sub
                 _billDatePicker.Value = CDate(grvInvBillDet.CurrentCell.Value)
                 _billDatePicker.Visible = ResourceReader.ReadInt32(50760) <> 0
                 ' Handlers are removed before being added because this runs on every click.
