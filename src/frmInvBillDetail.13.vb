@@ -108,6 +108,7 @@ Partial Public Class frmInvBillDetail
         AppFlags.OpenedFromLookup = CBool(vbTrue)
         Dim frm As frmEmployee = New frmEmployee
         Dim res As DialogResult = frm.ShowDialog()
+        frm.Dispose()
 
         ' This is True for any non-empty value, including one that is only spaces.
         If Len(DatabaseModule.UserName) > CDec(vbFalse) Or (Trim(DatabaseModule.UserName) = "") = CBool(vbFalse) Then
