@@ -63,10 +63,13 @@ Partial Public Class frmInvBillDetail
 		Try
 			DatabaseModule.Command = New OleDb.OleDbCommand("", DatabaseModule.Connection)
 			DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(DatabaseModule.Command)
-			DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
-			DatabaseModule.Adapter.Dispose()
-			DatabaseModule.Command.Dispose()
-			DatabaseModule.Connection.Close()
+			Try
+				DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
+			Finally
+				DatabaseModule.Adapter.Dispose()
+				DatabaseModule.Command.Dispose()
+				DatabaseModule.Connection.Close()
+			End Try
 			' Rows are read after the connection closes because the DataSet holds them in
 			' memory; only the first column of the first table becomes suggestions.
 			For Each CurrentRow In DatabaseModule.DataSet.Tables(0).Rows
@@ -129,7 +132,8 @@ Partial Public Class frmInvBillDetail
 					Pdf.Export(ArViewer.Document, SaveDialog.FileName)
 					' The saved file opens in the program associated with its type; a failure
 					' there is reported by the handler below.
-					Process.Start(SaveDialog.FileName)
+					Using Process.Start(SaveDialog.FileName)
+					End Using
 				End If
 			Catch ex As Exception
 				Dim D As DialogResult = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -158,7 +162,8 @@ Partial Public Class frmInvBillDetail
 					XlsSpare = New XlsExport()
 					Xls = New XlsExport()
 					Xls.Export(ArViewer.Document, SaveDialog.FileName)
-					Process.Start(SaveDialog.FileName)
+					Using Process.Start(SaveDialog.FileName)
+					End Using
 				End If
 			Catch ex As Exception
 				Dim D As DialogResult = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
