@@ -41,8 +41,6 @@ Partial Public Class frmInvBillDetail
         dtpDueDate.Value = Today
         dtpRefBillDate.Value = Today
 
-        txtDueDays.Text = StringDateHelpers.FormatDayDifference(dtpBillDate.Value, dtpDueDate.Value)
-
         ' An empty stored remark leaves the remark box blank.
         If RecordStore.Product.DefaultRemarks <> "" Then
             txtRemarks.Text = RecordStore.Product.DefaultRemarks
@@ -53,6 +51,7 @@ Partial Public Class frmInvBillDetail
         Dim dtmToday As Date = Today
         ' The due date is today plus DefaultDueDays, so 30 gives a date 30 days ahead.
         dtpDueDate.Value = dtmToday.AddDays(RecordStore.Product.DefaultDueDays)
+        txtDueDays.Text = StringDateHelpers.FormatDayDifference(dtpBillDate.Value, dtpDueDate.Value)
 
         txtAccount.Text = DatabaseModule.GetRecordText(RecordStore.Product.DefaultAccountId)
         txtAccount.Tag = RecordStore.Product.DefaultAccountId
