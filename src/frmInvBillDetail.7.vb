@@ -20,7 +20,7 @@ Partial Public Class frmInvBillDetail
         ' Single quotes are doubled so a name containing an apostrophe stays inside the quoted SQL
         ' literal.
         DatabaseModule.SqlText = StringTable2.GetString(89191) & Replace(ResonSocial, "'", "''") & StringTable2.GetString(90057)
-        Dim dtr As OleDbDataReader
+        Dim dtr As OleDbDataReader = Nothing
         Try
             DatabaseModule.Command = New OleDbCommand
             ' The shared connection is opened only when closed and is left open afterwards.
@@ -89,10 +89,11 @@ Partial Public Class frmInvBillDetail
                 tbCodeTva.Text = dtr(StringTable2.GetString(53590))
                 tbIce.Text = dtr(StringTable2.GetString(53609))
             End While
-            dtr.Close()
-            DatabaseModule.Command.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If dtr IsNot Nothing Then dtr.Close()
+            DatabaseModule.Command.Dispose()
         End Try
     End Sub
 #End Region
