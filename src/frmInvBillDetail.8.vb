@@ -16,7 +16,7 @@ Partial Public Class frmInvBillDetail
         ValueAssigner.Invoke(txtNum, "")
         DatabaseModule.SqlText = InstanceHolder095.Run(StringTable2.GetString(90102), sql, StringTable2.GetString(90350))
 
-        Dim dtr As OleDbDataReader
+        Dim dtr As OleDbDataReader = Nothing
 
         Try
             DatabaseModule.Command = PlanHolder.Run()
@@ -34,11 +34,15 @@ Partial Public Class frmInvBillDetail
                 SlotHolder075.Invoke(txtNum, SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11681))))
                 ValueAssigner.Invoke(txtNum, CObj(Holder48.Run(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660))))))
             End While
-
-            ReaderCloser.Invoke(dtr)
-            SlotHolder062.Invoke(DatabaseModule.Command)
         Catch exSql As Exception
             Dim result As DialogResult = CashDrawerLog.Run(ConsignmentHolder.Invoke(exSql))
+        Finally
+            If dtr IsNot Nothing Then
+                ReaderCloser.Invoke(dtr)
+            End If
+            If DatabaseModule.Command IsNot Nothing Then
+                SlotHolder062.Invoke(DatabaseModule.Command)
+            End If
         End Try
     End Sub
 
