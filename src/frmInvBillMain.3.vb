@@ -107,7 +107,7 @@ Partial Public Class frmInvBillMain
         c.UnboundType = DevExpress.Data.UnboundColumnType.String
         c.Visible = False
         c.OptionsColumn.AllowEdit = DEFAULT_EDIT
-        c.VisibleIndex = 92
+        c.VisibleIndex = -1
 
         c = GridView1.Columns.ColumnByFieldName("APUSVal")
         c.Caption = "Αξία απαλλασσόμενη"
