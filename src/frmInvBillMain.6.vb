@@ -117,6 +117,9 @@ Partial Public Class frmInvBillMain
                 DatabaseModule.IsDataLoaded = False
                 DatabaseModule.IsUpdating = False
             Catch ex As Exception
+                DatabaseModule.IsDataLoaded = False
+                DatabaseModule.IsUpdating = False
+                MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
