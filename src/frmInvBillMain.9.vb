@@ -22,9 +22,10 @@ Partial Public Class frmInvBillMain
             .RestoreDirectory = True
         End With
 
-        Dim Printer As PrintableComponentLink
-        Dim Printing As PrintingSystem
+        Dim Printer As PrintableComponentLink = Nothing
+        Dim Printing As PrintingSystem = Nothing
 
+        Try
         If dlgOp.ShowDialog = vbOK Then
             cxgSerieFHNumbers.OptionsPrint.AutoWidth = False
 
@@ -39,11 +40,16 @@ Partial Public Class frmInvBillMain
             Printer.PrintingSystem.ExportToPdf(dlgOp.FileName)
 
             ' Opens the exported file with the application registered for its extension.
-            System.Diagnostics.Process.Start(dlgOp.FileName)
+            Using System.Diagnostics.Process.Start(dlgOp.FileName)
+            End Using
 
         End If
 
-        btnGenerateRecFacture.Enabled = True
+        Finally
+            If Printer IsNot Nothing Then Printer.Dispose()
+            If Printing IsNot Nothing Then Printing.Dispose()
+            btnGenerateRecFacture.Enabled = True
+        End Try
 
     End Sub
 
@@ -78,12 +84,13 @@ Partial Public Class frmInvBillMain
             ' Walk the selection from the end so that deleting a row never shifts the handles
             ' still waiting to be processed.
             For j = varray.Length - 1 To 0 Step -1
-                If CLng(cxgSerieFHNumbers.GetRowCellValue(cxgSerieFHNumbers.FocusedRowHandle, cxgSerieFHNumbers.Columns("Id")).ToString()) = 0 Then
-                    Return
+                Dim rowHandle As Integer = varray(j)
+                If rowHandle < 0 Then Continue For
+                If CLng(cxgSerieFHNumbers.GetRowCellValue(rowHandle, cxgSerieFHNumbers.Columns("Id")).ToString()) = 0 Then
+                    Exit For
                 End If
 
-                Dim rowHandle As Integer = varray(j)
-                If rowHandle >= 0 Then IdFactura = CLng(cxgSerieFHNumbers.GetRowCellValue(rowHandle, "Id"))
+                IdFactura = CLng(cxgSerieFHNumbers.GetRowCellValue(rowHandle, "Id"))
                 Dim sstr As String = "Tipareste_Serie_OPF " & IdFactura
                 ' The second procedure runs only when the first load succeeds.
                 If (_database.LoadDatafromDataBase(sstr)) Then
@@ -128,6 +135,9 @@ Partial Public Class frmInvBillMain
             Support.DatabaseModule.IsUpdating = False
 
         Catch ex As Exception
+            Support.DatabaseModule.IsDataLoaded = True
+            Support.DatabaseModule.IsUpdating = False
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
