@@ -54,6 +54,7 @@ Partial Public Class frmInvoiceData
         ' The shared connection is opened only in that state and is left open after the read.
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(57468) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
+        Try
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
 
         nbRows = ResourceReader.ReadInt32(57472)
@@ -81,8 +82,10 @@ Partial Public Class frmInvoiceData
             nbRows = nbRows + ResourceReader.ReadInt32(57520)
         End While
 
-        DatabaseModule.Reader.Close()
-        DatabaseModule.Command.Dispose()
+        Finally
+            If DatabaseModule.Reader IsNot Nothing Then DatabaseModule.Reader.Close()
+            DatabaseModule.Command.Dispose()
+        End Try
 
         txtSearch.Text = ""
         txtSearch.Focus()
@@ -145,7 +148,8 @@ Partial Public Class frmInvoiceData
                     grdInvoiceData.ExportToXlsx(loSFD.FileName)
                 End If
                 ' Opens the saved file in the program associated with its extension.
-                Process.Start(loSFD.FileName)
+                Using Process.Start(loSFD.FileName)
+                End Using
             End If
             btnSaveFile.Enabled = ResourceReader.ReadInt32(57564) <> 0
         End If
