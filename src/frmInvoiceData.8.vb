@@ -12,7 +12,8 @@ Partial Public Class frmInvoiceData
         ' Disabled while the dialog and export run, and enabled again whether the user saves or
         ' cancels.
         btnSaveAsPdf.Enabled = False
-        Dim sfd As New SaveFileDialog()
+        Try
+        Using sfd As New SaveFileDialog()
         With sfd
             .Filter = StringTable2.GetString(33925)
             .Title = StringTable2.GetString(33968)
@@ -24,15 +25,19 @@ Partial Public Class frmInvoiceData
             ' Columns keep their on-screen widths in the PDF instead of being squeezed to the page
             ' width.
             gvInvoices.OptionsPrint.AutoWidth = False
-            Dim ps As New PrintingSystem()
-            Dim link As New PrintableComponentLink(ps)
+            Using ps As New PrintingSystem(), link As New PrintableComponentLink(ps)
             link.Component = grdInvoices
             link.CreateDocument()
             link.PrintingSystem.ExportToPdf(sfd.FileName)
             ' Opens the file with the default application, so the export must finish first.
-            Process.Start(sfd.FileName)
+            Using Process.Start(sfd.FileName)
+            End Using
+            End Using
         End If
+        End Using
+        Finally
         btnSaveAsPdf.Enabled = True
+        End Try
     End Sub
 
     Private Sub OnCheckInvoiceClick(sender As Object, e As EventArgs)
