@@ -7,7 +7,7 @@ Partial Public Class frmInvoiceDetail
     Private Function SaveInvoiceDetail2(Optional itemCode As String = "") As Boolean
         Dim result As Boolean = (ResourceReader.ReadInt32(67956) <> 0)
 
-        DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(123701), itemCode, StringTable2.GetString(10035))
+        DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(123701), Replace(itemCode, "'", "''"), StringTable2.GetString(10035))
 
         If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(67960) Then
             Holder081.Invoke(DatabaseModule.Connection)
@@ -17,6 +17,7 @@ Partial Public Class frmInvoiceDetail
         Holder49.Invoke(command, DatabaseModule.Connection)
         StatusBarHolder.Invoke(command, DatabaseModule.SqlText)
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(command)
+        Try
         Dim rowCount As Long = KestrelHolder.GetLimit(Me._dataGridView)
         InstanceHolder109.Invoke(DatabaseModule.Reader)
 
@@ -85,6 +86,11 @@ Partial Public Class frmInvoiceDetail
                 result = (ResourceReader.ReadInt32(68132) <> 0)
             End If
         End If
+        Catch
+            ReaderCloser.Invoke(DatabaseModule.Reader)
+            SlotHolder062.Invoke(command)
+            Throw
+        End Try
 
         ReaderCloser.Invoke(DatabaseModule.Reader)
         SlotHolder062.Invoke(command)
