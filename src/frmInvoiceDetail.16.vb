@@ -13,7 +13,7 @@ Partial Public Class frmInvoiceDetail
 
         Support.DatabaseModule.SqlText = Support.InstanceHolder095.Execute(Support.StringTable2.GetString(124561), invoiceNo, Support.StringTable2.GetString(90057))
 
-        Dim reader As OleDb.OleDbDataReader
+        Dim reader As OleDb.OleDbDataReader = Nothing
         Dim line1, line2, line4, line3 As String
 
         Try
@@ -151,6 +151,9 @@ Partial Public Class frmInvoiceDetail
             Support.ReaderCloser.Invoke(reader)
             Support.SlotHolder062.Invoke(Support.DatabaseModule.Command)
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             Support.CashDrawerLog.Execute(Support.ConsignmentHolder.Invoke(ex))
         End Try
     End Sub
