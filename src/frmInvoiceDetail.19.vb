@@ -58,10 +58,11 @@ Partial Class frmInvoiceDetail
         If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71412) Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71416) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
+        Else
+            ' Runs only for keys other than the matched one, so the flag set above is left in place,
+            ' as in the sibling handler.
+            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71420) <> 0)
         End If
-        ' Runs after the If for every key, so the flag it sets on e is the one left in place,
-        ' including for the matched key.
-        Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71420) <> 0)
     End Sub
 
     ''' <summary>
