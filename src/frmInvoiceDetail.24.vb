@@ -22,7 +22,7 @@ Partial Public Class frmInvoiceDetail
 
         If result Then
 
-            Dim dialog As DialogResult = MessageBox.Show("Save changes to this record?", "Confirm", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+            Dim dialog As DialogResult = MessageBox.Show("Invalid value", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Focus only succeeds on a visible control, so the detail tab is selected before
             ' focusing the customer box.
             _invoiceTabs.SelectedTab = _dataTabItem
