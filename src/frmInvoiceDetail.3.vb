@@ -106,7 +106,7 @@ Partial Class frmInvoiceDetail
         ' The shared DataSet is replaced on every call, dropping earlier results.
         DatabaseModule.DataSet = New DataSet()
 
-        ' An already open connection is reused. It is closed only after a successful fill.
+        ' An already open connection is reused. It is closed after the fill, whether or not it succeeds.
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
 
         Try
@@ -131,6 +131,10 @@ Partial Class frmInvoiceDetail
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If DatabaseModule.Adapter IsNot Nothing Then DatabaseModule.Adapter.Dispose()
+            If DatabaseModule.Command IsNot Nothing Then DatabaseModule.Command.Dispose()
+            DatabaseModule.Connection.Close()
         End Try
     End Sub
 
