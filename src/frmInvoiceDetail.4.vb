@@ -7,7 +7,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub LoadInvoiceDetail4()
         DatabaseModule.SqlText = StringTable2.GetString(13797)
-        Dim dr As OleDbDataReader
+        Dim dr As OleDbDataReader = Nothing
         Try
             DatabaseModule.Command = New OleDbCommand
             If DatabaseModule.Connection.State = ConstantTable.ReadInt32(64396) Then
@@ -26,10 +26,11 @@ Partial Public Class frmInvoiceDetail
                 _customerNameTextBox.Text = dr(StringTable2.GetString(32563)).ToString()
                 _addressTextBox.Text = dr(StringTable2.GetString(27406)).ToString()
             End While
-            dr.Close()
-            DatabaseModule.Command.Dispose()
         Catch ex As Exception
             Dim result As DialogResult = MessageBox.Show(ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If DatabaseModule.Command IsNot Nothing Then DatabaseModule.Command.Dispose()
         End Try
     End Sub
 
