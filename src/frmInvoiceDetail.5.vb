@@ -22,8 +22,8 @@ Partial Public Class frmInvoiceDetail
                 Dim dlgSave As New SaveFileDialog
                 With dlgSave
                     .Title = PubTranslate.Translate(5268)
-                    .DefaultExt = "rtf"
-                    .FileName = ExportFiles.GeneratePdfFileName()
+                    .DefaultExt = "xls"
+                    .FileName = System.IO.Path.ChangeExtension(ExportFiles.GeneratePdfFileName(), "xls")
                     .OverwritePrompt = True
 
                 End With
