@@ -33,6 +33,7 @@ Partial Public Class frmInvoiceDetail
         End If
         cmdEffectiveDt = New OleDbCommand(sriEffectiveDt, Support.DatabaseModule.Connection)
         Support.DatabaseModule.Reader = cmdEffectiveDt.ExecuteReader()
+        Try
         Dim i As Long = 0
         While Support.DatabaseModule.Reader.Read()
             If Support.DatabaseModule.Reader.HasRows Then
@@ -45,8 +46,10 @@ Partial Public Class frmInvoiceDetail
             End If
             i = i + 1
         End While
-        Support.DatabaseModule.Reader.Close()
-        cmdEffectiveDt.Dispose()
+        Finally
+            Support.DatabaseModule.Reader.Close()
+            cmdEffectiveDt.Dispose()
+        End Try
 
         Return _detailTable
 
