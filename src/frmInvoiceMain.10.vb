@@ -110,6 +110,7 @@ Partial Public Class frmInvoiceMain
 
         If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77928) Then
             ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77932) <> 0)
+            Try
             SaveFD = SelfHolder002.Execute()
 
             ReorderRules.Invoke(SaveFD, StringTable2.GetString(33925))
@@ -125,6 +126,7 @@ Partial Public Class frmInvoiceMain
 
                 PrintSys = SelfHolder093.Execute()
                 Rpt = ListItemFactory.Execute(PrintSys)
+                Try
                 BellHolder.Invoke(Rpt, gridInvMain)
 
                 ' The link is built over gridInvMain first, and this call runs before the file is
@@ -133,7 +135,15 @@ Partial Public Class frmInvoiceMain
                 ProtectedSelfHolder071.Invoke(Holder1252.Invoke(Rpt), AuditHolder.Invoke(SaveFD))
 
                 Dim Processrun As System.Diagnostics.Process = InstanceHolder146.Execute(AuditHolder.Invoke(SaveFD))
+                Finally
+                    Rpt.Dispose()
+                    PrintSys.Dispose()
+                End Try
             End If
+
+            Catch ex As Exception
+                Dim result As DialogResult = SelfHolder112.Execute(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+            End Try
 
             ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77948) <> 0)
         End If
