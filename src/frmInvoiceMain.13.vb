@@ -27,7 +27,7 @@ Partial Public Class frmInvoiceMain
         col = GridView_Products.Columns.ColumnByFieldName(BaseProductsGridFieldNames.GroupEnabled)
         col.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Custom
         col.SummaryItem.FieldName = BaseProductsGridFieldNames.GroupDueAmount
-        Dim groupItem As GridGroupSummaryItem = GridView_Products.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupEnabled)
+        Dim groupItem As GridGroupSummaryItem = GridView_Products.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupDueAmount)
 
         col_GrofitInSalePercent = New GridColumn
         col_GrofitInSalePercent = GridView_Products.Columns.ColumnByFieldName(BaseProductsGridFieldNames.GroupProductProfit)
