@@ -49,7 +49,7 @@ Partial Public Class frmInvoiceMain
             Else
                 ModuleHolder.Invoke(lblRecordCount, StringTable2.GetString(35966))
             End If
-            AddressHolder.Invoke(lblInfo, CompanyHolder.Invoke(lblRecordCount) + CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(75168))
+            AddressHolder.Invoke(lblInfo, CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(75168))
             objMainView = txtDetail_DetailGrid
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75172)), StringTable2.GetString(27322))
             ReceiptPrinter2.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75176)), CBool(ResourceReader.ReadInt32(75180)))
