@@ -58,7 +58,7 @@ Partial Public Class frmInvoiceMain
             ' all three displays at once.
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75668), HorzAlignment)
-            .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75672), HorzAlignment)
+            .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75672), HorzAlignment)
             Dim priceIndex As Integer = gvParts.Columns.IndexOf(pcol)
             pcol.Visible = ResourceReader.ReadInt32(75676) <> 0
         End With
@@ -70,7 +70,7 @@ Partial Public Class frmInvoiceMain
             .DisplayFormat.FormatType = CType(ResourceReader.ReadInt32(75684), FormatType)
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75688), HorzAlignment)
-            .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75692), HorzAlignment)
+            .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75692), HorzAlignment)
             Dim discountIndex As Integer = gvParts.Columns.IndexOf(pcol)
             pcol.Visible = ResourceReader.ReadInt32(75696) <> 0
         End With
