@@ -218,7 +218,7 @@ Partial Public Class frmInvoiceMain
                     Exit Sub
                 End If
                 ' The three flags are written before the detail window opens and written again
-                ' after it returns; a new flag belongs in both groups.
+                ' after it returns or fails; a new flag belongs in each group.
                 Support.DatabaseModule.IsDataLoaded = Support.ResourceReader.ReadInt32(76544) <> 0
                 Support.DatabaseModule.IsUpdating = Support.ResourceReader.ReadInt32(76548) <> 0
                 Support.AppFlags.IsBusy = Support.ResourceReader.ReadInt32(76552) <> 0
@@ -227,6 +227,10 @@ Partial Public Class frmInvoiceMain
                 Support.DatabaseModule.IsUpdating = Support.ResourceReader.ReadInt32(76560) <> 0
                 Support.AppFlags.IsBusy = Support.ResourceReader.ReadInt32(76564) <> 0
             Catch ex As Exception
+                Support.DatabaseModule.IsDataLoaded = Support.ResourceReader.ReadInt32(76556) <> 0
+                Support.DatabaseModule.IsUpdating = Support.ResourceReader.ReadInt32(76560) <> 0
+                Support.AppFlags.IsBusy = Support.ResourceReader.ReadInt32(76564) <> 0
+                System.Windows.Forms.MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
