@@ -41,6 +41,7 @@ Partial Public Class frmInvoiceMain
 		If CInt(DatabaseModule.Connection.State) = ResourceReader.ReadInt32(77384) Then DatabaseModule.Connection.Open()
 		DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
 		DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+		Try
 		' b counts the rows read, starting from a stored value and stepping by another, and is
 		' shown in the count label.
 		b = ResourceReader.ReadInt32(77388)
@@ -52,8 +53,10 @@ Partial Public Class frmInvoiceMain
 			End If
 			b = b + ResourceReader.ReadInt32(77436)
 		Loop
+		Finally
 		DatabaseModule.Reader.Close()
 		DatabaseModule.Command.Dispose()
+		End Try
 
 		txtSearch.Text = ""
 		txtSearch.Focus()
