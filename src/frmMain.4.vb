@@ -11,10 +11,10 @@ Partial Public Class frmMain
     Dim params() As String
     Dim dt As DataTable
     If Connection.State = ConnectionState.Closed Then Connection.Open()
-    ReDim params(0)
-    params(0) = tblName
-    ' The single restriction is the table name; any returned row counts as the table existing.
-    dt = Connection.GetSchema("TABLES_CATALOG", params)
+    ReDim params(2)
+    params(2) = tblName
+    ' The third restriction is the table name; any returned row counts as the table existing.
+    dt = Connection.GetSchema("Tables", params)
     If dt.Rows.Count = 0 Then
       hasData = False
     Else
