@@ -20,6 +20,7 @@ Partial Public Class frmPrintSlip
         DatabaseModule.SqlText = StringTable2.GetString(192240)
         DatabaseModule.Adapter = SharedHolder082.InvokeStatic(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.DataSet = SelfHolder017.InvokeStatic()
+        Try
         ' Both branches read from this one DataSet. The query must therefore yield the tables
         ' selected by both the quiet and the standard index, even though only one branch runs.
         Dim iFilled As Integer = InstanceHolder002.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
@@ -162,9 +163,11 @@ Partial Public Class frmPrintSlip
             RecordStore.Product.SlipSetting51 = Holder48.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87048)), StringTable2.GetString(195386))))
             dtbStandard = DataTableHolder.Value
         End If
-        ' These calls act on the shared dataset and adapter after both branches have finished
-        ' reading. Any new read from the tables must go above them.
+        Finally
+        ' These calls act on the shared dataset and adapter after the branch has finished or
+        ' stopped reading. Any new read from the tables must go above them.
         InstanceHolder062.Invoke(DatabaseModule.DataSet)
         SlotHolder062.Invoke(DatabaseModule.Adapter)
+        End Try
     End Sub
 End Class
