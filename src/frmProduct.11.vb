@@ -14,6 +14,7 @@ Partial Public Class frmProduct
     ''' fields and resets both combos.
     ''' </summary>
     Private Sub SetControlsEnabled(ByVal Enable As Boolean)
+        Dim previousImage As Image = picProduct.Image
         gcArea.Enabled = Enable
         gcCustomField.Enabled = Enable
         ' A control is enabled only when the flag's 1 or 0 equals the configured value.
@@ -62,6 +63,9 @@ Partial Public Class frmProduct
             txtMinStock.ReadOnly = ResourceReader.ReadInt32(91324) <> 0
             txtOpeningStock.ReadOnly = ResourceReader.ReadInt32(91328) <> 0
             picProduct.Image = Image.FromFile(_imagePath & StringTable2.GetString(199496))
+        End If
+        If previousImage IsNot Nothing AndAlso previousImage IsNot picProduct.Image Then
+            previousImage.Dispose()
         End If
     End Sub
 #End Region
@@ -118,13 +122,13 @@ Partial Public Class frmProduct
                     ReportContext.ActiveDocument.MessageForm.ShowDialog()
                     ' Lets pending window messages run once the dialog closes.
                     Application.DoEvents()
+                    SetControlsEnabled(ResourceReader.ReadInt32(91408) <> 0)
+                    txtProductCode.ReadOnly = ResourceReader.ReadInt32(91412) <> 0
+                    txtProductCode.TabStop = ResourceReader.ReadInt32(91416) <> 0
+                    grdProductView.DeleteRow(grdProductView.FocusedRowHandle)
+                    ' The count is read after DeleteRow, so it already reflects the removed row.
+                    lblRecordCount.Text = StringTable2.GetString(29531) & CStr(grdProductView.RowCount) & StringTable2.GetString(29550)
                 End If
-                SetControlsEnabled(ResourceReader.ReadInt32(91408) <> 0)
-                txtProductCode.ReadOnly = ResourceReader.ReadInt32(91412) <> 0
-                txtProductCode.TabStop = ResourceReader.ReadInt32(91416) <> 0
-                grdProductView.DeleteRow(grdProductView.FocusedRowHandle)
-                ' The count is read after DeleteRow, so it already reflects the removed row.
-                lblRecordCount.Text = StringTable2.GetString(29531) & CStr(grdProductView.RowCount) & StringTable2.GetString(29550)
             End If
         End If
     End Sub
