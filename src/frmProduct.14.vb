@@ -59,6 +59,7 @@ Partial Public Class frmProduct
 
             ' The button stays disabled while the dialog and export run.
             bbtnCategory.Enabled = False
+            Try
 
             Dim SaveFileDialog1 As New SaveFileDialog()
             With SaveFileDialog1
@@ -80,7 +81,9 @@ Partial Public Class frmProduct
                 ' Opens the exported file in the program associated with its extension.
                 Dim pro As System.Diagnostics.Process = Process.Start(SaveFileDialog1.FileName)
             End If
-            bbtnCategory.Enabled = True
+            Finally
+                bbtnCategory.Enabled = True
+            End Try
         End If
     End Sub
 #End Region
