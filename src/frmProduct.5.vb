@@ -11,7 +11,7 @@ Partial Public Class frmProduct
         Dim columnIndex As Integer
         If blnDesignerReq Then
             If rowJournalId = enumTransactionForm.PurchaseOrder Then
-                DatabaseModule.SqlText = DatabaseModule.SqlText & ", Product " & Trim(lblMessage.Text).Replace("'", "''") & " , Item_Type " & Trim(lblMessage.Text).Replace("'", "''") & " , User_Desc " & Trim(lblMessage.Text).Replace("'", "''") & " , Vendor_Name "
+                DatabaseModule.SqlText = DatabaseModule.SqlText & ", Product " & Trim(lblMessage.Text).Replace("'", "''") & " , Item_Type " & Trim(lblMessage.Text).Replace("'", "''") & " , User_Desc " & Trim(lblMessage.Text).Replace("'", "''") & " , Vendor_Name " & Trim(lblMessage.Text).Replace("'", "''") & ")"
             Else
                 DatabaseModule.SqlText = DatabaseModule.SqlText & ", Product " & CStr(rowJournalId) & ")"
             End If
