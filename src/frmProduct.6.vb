@@ -58,6 +58,7 @@ Partial Public Class frmProduct
         If Support.DatabaseModule.Connection.State = ConnectionState.Closed Then Support.DatabaseModule.Connection.Open()
         Support.DatabaseModule.Command = New OleDb.OleDbCommand(Support.DatabaseModule.SqlText, Support.DatabaseModule.Connection)
         Support.DatabaseModule.Reader = Support.DatabaseModule.Command.ExecuteReader()
+        Try
         lngCount = 0
         img = Support.LogoImageHolder.LogoImage
 
@@ -68,12 +69,12 @@ Partial Public Class frmProduct
                     ' missing file falls back to the same default picture file.
                     If Support.DatabaseModule.Reader(Support.StringTable2.GetString(199473)).ToString() <> "" Then
                         If IO.File.Exists(_imagePath & Support.DatabaseModule.Reader(Support.StringTable2.GetString(199473)).ToString()) = False Then
-                            img = Image.FromFile(_imagePath & Support.StringTable2.GetString(199496))
+                            img = LoadImageCopy(_imagePath & Support.StringTable2.GetString(199496))
                         Else
-                            img = Image.FromFile(_imagePath & Support.DatabaseModule.Reader(Support.StringTable2.GetString(199473)).ToString())
+                            img = LoadImageCopy(_imagePath & Support.DatabaseModule.Reader(Support.StringTable2.GetString(199473)).ToString())
                         End If
                     Else
-                        img = Image.FromFile(_imagePath & Support.StringTable2.GetString(199496))
+                        img = LoadImageCopy(_imagePath & Support.StringTable2.GetString(199496))
                     End If
                 End If
 
@@ -88,14 +89,22 @@ Partial Public Class frmProduct
         End While
 
         _currentPicturePath = Support.TextHolder.Value
-        Support.DatabaseModule.Reader.Close()
-        Support.DatabaseModule.Command.Dispose()
+        Finally
+            Support.DatabaseModule.Reader.Close()
+            Support.DatabaseModule.Command.Dispose()
+        End Try
         ' Clearing the box means a later text search starts from empty text unless it is
         ' retyped.
         cbProductAlpha.Text = ""
         cbProductAlpha.Focus()
         lblRecordCount.Text = Support.StringTable2.GetString(29531) & CStr(lngCount) & Support.StringTable2.GetString(29550)
         Return _productTable
+    End Function
+
+    Private Function LoadImageCopy(ByVal strPath As String) As Image
+        Using imgFile As Image = Image.FromFile(strPath)
+            Return New Bitmap(imgFile)
+        End Using
     End Function
 #End Region
 
