@@ -27,6 +27,7 @@ Public Class frmProgressUpdate
     Private Sub frmProgressUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Overrides the designer's 100 ms interval; fourteen ticks of 10 reach 140, so the form
         ' closes after about 2.8 seconds.
+        Me.ProgressBar.Maximum = 140
         Me.UpdateTimer.Interval = 200
         Me.UpdateTimer.Enabled = True
     End Sub
