@@ -31,7 +31,7 @@ Partial Public Class frmQuotationDetail
         ' literal instead of ending the literal early; for example AB'C becomes AB''C.
         DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(215043), Replace(pCode, "'", "''"), StringTable2.GetString(232))
 
-        Dim oData As OleDbDataReader
+        Dim oData As OleDbDataReader = Nothing
         Dim sPart1 As String, sPart2 As String, sPart4 As String, sPart3 As String
 
         Try
@@ -190,15 +190,17 @@ Partial Public Class frmQuotationDetail
 
             End While
 
-            ReaderCloser.Invoke(oData)
-            SlotHolder062.Invoke(DatabaseModule.Command)
-
         Catch exp As Exception
             ' The exception is handled here and not rethrown; fields already written from earlier
             ' rows, or earlier in the current row, keep their values.
             NavigationBar.Execute(exp)
             Dim dlgResult As DialogResult = CashDrawerLog.Execute(ConsignmentHolder.Invoke(exp))
             FilterPanel.Execute()
+        Finally
+            If oData IsNot Nothing Then
+                ReaderCloser.Invoke(oData)
+                SlotHolder062.Invoke(DatabaseModule.Command)
+            End If
         End Try
 
     End Sub
