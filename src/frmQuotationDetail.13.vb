@@ -9,7 +9,7 @@ Partial Public Class frmQuotationDetail
         cmbCustomer.Items.Clear()
         cmbCustomer.Tag = ""
         DatabaseModule.SqlText = StringTable2.GetString(90102) & filter & StringTable2.GetString(90350)
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
         Try
             DatabaseModule.Command = New OleDbCommand()
             If DatabaseModule.Connection.State = ResourceReader.ReadInt32(101284) Then
@@ -25,6 +25,7 @@ Partial Public Class frmQuotationDetail
             reader.Close()
             DatabaseModule.Command.Dispose()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -53,7 +54,7 @@ Partial Public Class frmQuotationDetail
                     Return
                 End If
                 If dgvItems.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101372)).Value = StringTable2.GetString(124548) Then
-                    DatabaseModule.SqlText = StringTable2.GetString(125639) & UCase(Trim(dgvItems.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101380)).Value.ToString())) & StringTable2.GetString(232)
+                    DatabaseModule.SqlText = StringTable2.GetString(125639) & Replace(UCase(Trim(dgvItems.Rows(rowIndex).Cells(ResourceReader.ReadInt32(101380)).Value.ToString())), "'", "''") & StringTable2.GetString(232)
                     If _dataBase.RecordExists(DatabaseModule.SqlText) Then
                         MessageBox.Show(StringTable2.GetString(125474) & CStr(rowIndex + ResourceReader.ReadInt32(101384)) & StringTable2.GetString(125773), StringTable2.GetString(125612), CType(ResourceReader.ReadInt32(101388), MessageBoxButtons), CType(ResourceReader.ReadInt32(101392), MessageBoxIcon))
                         Return
@@ -79,7 +80,7 @@ Partial Public Class frmQuotationDetail
             If copyBack(0) Then numberBox.Tag = copyArgs(0)
 
             If enteredNumber <> storedNumber Then
-                DatabaseModule.SqlText = StringTable2.GetString(216016) & UCase(txtQuotationNo.Text) & StringTable2.GetString(232)
+                DatabaseModule.SqlText = StringTable2.GetString(216016) & Replace(UCase(txtQuotationNo.Text), "'", "''") & StringTable2.GetString(232)
                 If _dataBase.GetRecordCount(DatabaseModule.SqlText) > ResourceReader.ReadInt32(101448) Then
                     Dim loadExisting As Integer
                     If Not chkOverwrite.Enabled OrElse Not chkOverwrite.Checked Then
