@@ -9,7 +9,7 @@ Partial Public Class frmQuotationDetail
 
         ' Column 1 of every row except the last is joined in order. Every included row needs a
         ' value in that cell, since a missing one fails on ToString.
-        For i As Byte = 0 To grdBatch.RowCount - 2
+        For i As Integer = 0 To grdBatch.RowCount - 2
             ' The last included row is appended without the separator that earlier rows get.
             If (i = grdBatch.Rows.Count - 2) = False Then
                 D = D & grdBatch.Rows(i).Cells(1).Value.ToString & ""
@@ -32,7 +32,7 @@ Partial Public Class frmQuotationDetail
         C = DT2.Rows(0)(0).ToString
         B = ""
         Dim Year As Integer
-        If CBool(DT2.Rows(0)(1)) Then B = ""
+        If Not IsDBNull(DT2.Rows(0)(1)) Then B = ""
         D = ""
         If CBool(DT2.Rows(0)(2)) Then
             Year = CInt(Microsoft.VisualBasic.Right(Format(Now, ""), 2))
@@ -60,7 +60,7 @@ Partial Public Class frmQuotationDetail
         If pReqNo = 0 Or IsNothing(pReqNo) Then
             Return 0
         Else
-            Return CInt(_dataBase.ExecuteScalarSQL("SELECT ID FROM Requisition WHERE ReqNo="))
+            Return CInt(_dataBase.ExecuteScalarSQL("SELECT ID FROM Requisition WHERE ReqNo=" & CStr(pReqNo)))
         End If
     End Function
     Private Function GetCheckBoxValue(ByRef Ischeck As CheckBox) As Byte
@@ -118,6 +118,7 @@ Partial Public Class frmQuotationDetail
         AppFlags.SelectMode = True
         Dim oItem As New frmEmployee
         Dim x As DialogResult = oItem.ShowDialog
+        oItem.Dispose()
         If Val(DatabaseModule.UserName) > 0 Or (DatabaseModule.UserName = "" = True) Then
             LoadQuotationDetails(DatabaseModule.UserName)
         End If
