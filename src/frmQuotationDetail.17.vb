@@ -126,7 +126,7 @@ Partial Public Class frmQuotationDetail
 
             SetNextControlFocus(sender)
         Else
-            e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
+            e.Handled = Not (Char.IsDigit(e.KeyChar) OrElse Char.IsControl(e.KeyChar))
         End If
     End Sub
 
