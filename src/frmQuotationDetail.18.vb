@@ -79,9 +79,9 @@ Partial Public Class frmQuotationDetail
         ' Enter's character code 13 equals Keys.Enter, so this test catches Enter.
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = 1
-            ' CDbl throws on empty or non-numeric text. A length of 12.5 goes in as 12.5, then the
+            ' Empty or non-numeric text is skipped, as CDbl would throw on it. A length of 12.5 goes in as 12.5, then the
             ' separator, then 0, so width is 0.
-            cmbPickDimension.Text = FormatDimension(CDbl(txtLength.Text) & LBXDimensionSeparatorComboSeparate & "0")
+            If IsNumeric(txtLength.Text) Then cmbPickDimension.Text = FormatDimension(CDbl(txtLength.Text) & LBXDimensionSeparatorComboSeparate & "0")
         Else
             e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
         End If
@@ -94,7 +94,7 @@ Partial Public Class frmQuotationDetail
         If Asc(e.KeyChar) = Keys.Enter Then
             e.Handled = 1
             ' Width goes second, with length 0.
-            cmbPickDimension.Text = FormatDimension("0" & LBXDimensionSeparatorComboSeparate & CDbl(txtWidth.Text))
+            If IsNumeric(txtWidth.Text) Then cmbPickDimension.Text = FormatDimension("0" & LBXDimensionSeparatorComboSeparate & CDbl(txtWidth.Text))
         Else
             e.Handled = StringDateHelpers.IsWeekendDay(Asc(e.KeyChar))
         End If
