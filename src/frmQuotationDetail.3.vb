@@ -138,9 +138,6 @@ Partial Public Class frmQuotationDetail
             End If
             DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(DatabaseModule.Command)
             DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
-            DatabaseModule.Adapter.Dispose()
-            DatabaseModule.Command.Dispose()
-            DatabaseModule.Connection.Close()
 
             ' Only the first column of the first table is used, one entry per row, duplicates
             ' included.
@@ -149,6 +146,10 @@ Partial Public Class frmQuotationDetail
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If DatabaseModule.Adapter IsNot Nothing Then DatabaseModule.Adapter.Dispose()
+            If DatabaseModule.Command IsNot Nothing Then DatabaseModule.Command.Dispose()
+            DatabaseModule.Connection.Close()
         End Try
     End Sub
 
