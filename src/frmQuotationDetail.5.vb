@@ -161,6 +161,7 @@ Partial Class frmQuotationDetail
         RemoveActivityCopy.UseColumnTextForButtonValue = True
         RemoveActivityCopy.Width = 60
         RemoveActivityCopy.ReadOnly = False
+        RemoveActivityCopy.Visible = gi_Editable <> 0
 
         ' SubTotalColumn
         SubTotalColumn.Name = gs_TotalWVAT
