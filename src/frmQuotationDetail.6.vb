@@ -30,6 +30,7 @@ Partial Public Class frmQuotationDetail
         End If
         command = New OleDbCommand(selectString, DatabaseModule.Connection)
         DatabaseModule.Reader = command.ExecuteReader()
+        Try
         rowCount = ResourceReader.ReadInt32(99996)
         While DatabaseModule.Reader.Read()
 
@@ -48,8 +49,10 @@ Partial Public Class frmQuotationDetail
             rowCount += ResourceReader.ReadInt32(100012)
         End While
 
+        Finally
         DatabaseModule.Reader.Close()
         command.Dispose()
+        End Try
 
         Return _quotationTable
     End Function
