@@ -28,6 +28,7 @@ Partial Public Class frmQuotationDetail
         cmd.Connection = DatabaseModule.Connection
         cmd.CommandText = DatabaseModule.SqlText
         DatabaseModule.Reader = cmd.ExecuteReader()
+        Try
         ' Captured before any row is added, so it is the index the appended line will get.
         newRowIndex = dgvItems.RowCount
         ' Only the first matching record is read. With no record the grid is left unchanged and
@@ -92,8 +93,10 @@ Partial Public Class frmQuotationDetail
         End If
         ' The shared reader is closed on every path that reaches here, so later commands on the
         ' shared connection can open their own reader.
-        DatabaseModule.Reader.Close()
-        cmd.Dispose()
+        Finally
+            DatabaseModule.Reader.Close()
+            cmd.Dispose()
+        End Try
         txtSearch.Text = ""
         txtSearch.Focus()
         Return isSaved
