@@ -53,6 +53,7 @@ Partial Public Class frmQuotationDetail
                 Else
                     If ValidateUnit(CType(RowEdit.Cells(UG010002Quotation.colDESI01001_GridDet), String), CType(RowEdit.Cells(UG010002Quotation.colDESI02001_GridDet), String), FrmInsertQuantityPriceTag, SB1100.Cells(_SC100_Stock.colUnit1_SC100), CType(RowEdit.Cells(UG010002Quotation.colIDUN100_GridDet), String), SB1100.Cells(_SC100_Stock.colIDUN100_SC100)) = False Then Err = True
                 End If
+                If Err Then DeleteRowFromGridDet(UQR)
             End If
             FrmInsertQuantityPriceTag = ""
             Exit Sub
