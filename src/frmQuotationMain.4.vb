@@ -57,7 +57,7 @@ Partial Public Class frmQuotationMain
             ' text changes all three together.
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(105988), DevExpress.Utils.HorzAlignment)
-            .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(105992), DevExpress.Utils.HorzAlignment)
+            .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(105992), DevExpress.Utils.HorzAlignment)
             Dim fifthIndex As Integer = Me.GridViewQuotationLines.Columns.IndexOf(col)
             col.Visible = ResourceReader.ReadInt32(105996) <> 0
         End With
@@ -69,7 +69,7 @@ Partial Public Class frmQuotationMain
             .DisplayFormat.FormatType = CType(ResourceReader.ReadInt32(106004), DevExpress.Utils.FormatType)
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(106008), DevExpress.Utils.HorzAlignment)
-            .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(106012), DevExpress.Utils.HorzAlignment)
+            .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(106012), DevExpress.Utils.HorzAlignment)
             Dim sixthIndex As Integer = Me.GridViewQuotationLines.Columns.IndexOf(col)
             col.Visible = ResourceReader.ReadInt32(106016) <> 0
         End With
