@@ -51,8 +51,8 @@ Partial Public Class frmQuotationMain
             If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(resultGrid))) = ConstantTable.ReadInt32(106604) Then
                 Exit Sub
             End If
-            ' If ShowQuotationDetail throws, the empty Catch skips the resets below, and these
-            ' three flags keep the values set here.
+            ' If ShowQuotationDetail throws, the Catch sets these three flags to the values used
+            ' by the resets below and shows the error.
             DatabaseModule.IsDataLoaded = ConstantTable.ReadInt32(106608) <> 0
             DatabaseModule.IsRowChanged = ConstantTable.ReadInt32(106612) <> 0
             AppFlags.IsLoading = ConstantTable.ReadInt32(106616) <> 0
@@ -61,6 +61,10 @@ Partial Public Class frmQuotationMain
             DatabaseModule.IsRowChanged = ConstantTable.ReadInt32(106624) <> 0
             AppFlags.IsLoading = ConstantTable.ReadInt32(106628) <> 0
         Catch ex As Exception
+            DatabaseModule.IsDataLoaded = ConstantTable.ReadInt32(106620) <> 0
+            DatabaseModule.IsRowChanged = ConstantTable.ReadInt32(106624) <> 0
+            AppFlags.IsLoading = ConstantTable.ReadInt32(106628) <> 0
+            Dim result As System.Windows.Forms.DialogResult = RoomHolder.InvokeShared(DayHolder.InvokeShared(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
         End Try
     End Sub
 
