@@ -29,6 +29,7 @@ Partial Public Class frmQuotationMain
             End If
             rowCounter = rowCounter + 1
         End While
+        DatabaseModule.Reader.Close()
         gridQuotations.DataSource = _quotationTable
         BuildGroupSummaries()
         recordCount = _quotationTable.Rows.Count
