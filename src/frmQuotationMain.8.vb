@@ -23,8 +23,8 @@ Partial Public Class frmQuotationMain
                 MessageBox.Show(Support.StringTable2.GetString(31967), Support.StringTable2.GetString(9311), CType(Support.ConstantTable.ReadInt32(106968), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(106972), MessageBoxIcon))
             Else
                 Try
-                    ' A null cell makes ToString throw, and the empty Catch below then ends
-                    ' the handler with no message.
+                    ' A null cell makes ToString throw, and the Catch below then ends
+                    ' the handler by showing the error message.
                     quotationNo = CLng(quotationGridView.GetRowCellValue(quotationGridView.FocusedRowHandle, quotationGridView.Columns(Support.StringTable2.GetString(205762))).ToString())
                     quotationText = quotationGridView.GetRowCellValue(quotationGridView.FocusedRowHandle, quotationGridView.Columns(Support.StringTable2.GetString(121696))).ToString()
                     If quotationNo = Support.ConstantTable.ReadInt32(106976) Then
@@ -40,16 +40,17 @@ Partial Public Class frmQuotationMain
                             _database.RunSQL(sql)
                             Support.ReportContext.ActiveDocument.MessageForm = My.Forms.frmMessage
                             Support.ReportContext.ActiveDocument.MessageForm.ShowDialog()
-                        End If
-                        ' This runs whether or not the first statement succeeded, so the grid
-                        ' row is removed either way.
+                        ' This runs only when the first statement succeeded, so the grid
+                        ' row is kept otherwise.
                         quotationGridView.DeleteRow(quotationGridView.FocusedRowHandle)
                         totalLabel.Text = Support.StringTable2.GetString(29531) & CStr(quotationGridView.RowCount) & Support.StringTable2.GetString(29550)
                         ' Reads totalLabel's position and width after its text is set, so
                         ' statusLabel follows the new text.
                         statusLabel.Left = totalLabel.Left + totalLabel.Width + Support.ConstantTable.ReadInt32(106996)
+                        End If
                     End If
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, Support.StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(107032), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(107036), MessageBoxIcon))
                 End Try
             End If
         End If
@@ -99,8 +100,8 @@ Partial Public Class frmQuotationMain
     End Sub
 
     ''' <summary>
-    ''' Exports the grid as PDF and opens it. With no Try here, an exception skips the closing
-    ''' toolbar assignment.
+    ''' Exports the grid as PDF and opens it. The closing toolbar assignment runs even when an
+    ''' exception is raised.
     ''' </summary>
     Private Sub PrintQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem37.Click
         Dim saveDialog As SaveFileDialog
@@ -110,6 +111,7 @@ Partial Public Class frmQuotationMain
             Exit Sub
         End If
         mainToolbar.Enabled = Support.ConstantTable.ReadInt32(107048) <> 0
+        Try
         saveDialog = New SaveFileDialog()
         With saveDialog
             .Filter = Support.StringTable2.GetString(33925)
@@ -124,13 +126,20 @@ Partial Public Class frmQuotationMain
             quotationGridView.OptionsPrint.AutoWidth = Support.ConstantTable.ReadInt32(107060) <> 0
             printSystem = New DevExpress.XtraPrinting.PrintingSystem()
             printLink = New DevExpress.XtraPrinting.PrintableComponentLink(printSystem)
+            Try
             printLink.Component = quotationGrid
             ' The document must be built before ExportToPdf, which writes the pages built
             ' here.
             printLink.CreateDocument()
             printLink.PrintingSystem.ExportToPdf(saveDialog.FileName)
             Process.Start(saveDialog.FileName)
+            Finally
+                printLink.Dispose()
+                printSystem.Dispose()
+            End Try
         End If
+        Finally
         mainToolbar.Enabled = Support.ConstantTable.ReadInt32(107064) <> 0
+        End Try
     End Sub
 End Class
