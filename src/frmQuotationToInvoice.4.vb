@@ -47,30 +47,39 @@ Partial Public Class frmQuotationToInvoice
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(108996) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New System.Data.OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
 
         lngRow = ResourceReader.ReadInt32(109000)
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
                 _dataTable.Rows.Add(New Object() {
-                    DatabaseModule.Reader(StringTable2.GetString(205762)).ToString(),
-                    DatabaseModule.Reader(StringTable2.GetString(27341)).ToString(),
+                    ReaderValue(StringTable2.GetString(205762)),
+                    ReaderValue(StringTable2.GetString(27341)),
                     DatabaseModule.Reader(StringTable2.GetString(121696)).ToString(),
                     DatabaseModule.Reader(StringTable2.GetString(27406)).ToString(),
-                    DatabaseModule.Reader(StringTable2.GetString(121719)).ToString(),
-                    DatabaseModule.Reader(StringTable2.GetString(27452)).ToString(),
+                    ReaderValue(StringTable2.GetString(121719)),
+                    ReaderValue(StringTable2.GetString(27452)),
                     DatabaseModule.Reader(StringTable2.GetString(183666)).ToString(),
-                    DatabaseModule.Reader(StringTable2.GetString(27584)).ToString()})
+                    ReaderValue(StringTable2.GetString(27584))})
             End If
             lngRow = lngRow + ResourceReader.ReadInt32(109040)
         End While
 
-        DatabaseModule.Reader.Close()
-        DatabaseModule.Command.Dispose()
+        Finally
+            DatabaseModule.Reader.Close()
+            DatabaseModule.Command.Dispose()
+        End Try
         txtSearch.Text = ""
         txtSearch.Focus()
         lblRecordCount.Text = StringTable2.GetString(29531) & lngRow & StringTable2.GetString(29550)
 
         Return _dataTable
+    End Function
+
+    Private Function ReaderValue(strColumn As String) As Object
+        Dim objValue As Object = DatabaseModule.Reader(strColumn)
+        If IsDBNull(objValue) Then Return DBNull.Value
+        Return objValue.ToString()
     End Function
 
     Private Sub CloseForm(sender As Object, e As EventArgs) Handles btnClose.Click
