@@ -21,7 +21,7 @@ Partial Public Class frmReceivedDetail
         ' Single quotes are doubled so a quote inside the key stays within the SQL string
         ' literal.
         DatabaseModule.SqlText = StringTable2.GetString(237291) & Replace(_date, "'", "''") & StringTable2.GetString(238157)
-        Dim dr As OleDbDataReader
+        Dim dr As OleDbDataReader = Nothing
         Dim firstPart, secondPart, fourthPart, thirdPart As String
         Try
             DatabaseModule.Command = New OleDbCommand()
@@ -59,7 +59,7 @@ Partial Public Class frmReceivedDetail
                 fourthPart = Trim(dr(StringTable2.GetString(53573)).ToString())
                 ' When this value equals the stored one, the address and the check boxes are
                 ' left as they were.
-                If CDbl(dr(StringTable2.GetString(232376)).ToString()) <> ResourceReader.ReadDouble(118296) Then
+                If Val(dr(StringTable2.GetString(232376)).ToString()) <> ResourceReader.ReadDouble(118296) Then
                     If CBool(dr(StringTable2.GetString(53558)).ToString()) = False Then
                         If CDbl(dr(StringTable2.GetString(87840)).ToString()) <> ResourceReader.ReadDouble(118312) Then
                             ' When the second and third parts are both empty, only the first
@@ -106,11 +106,12 @@ Partial Public Class frmReceivedDetail
                 Me.txtAddressLine4.Text = fourthPart
                 Me.txtPhoneNo.Text = Trim(dr(StringTable2.GetString(53590)).ToString())
             End While
-            dr.Close()
-            DatabaseModule.Command.Dispose()
         Catch ex As Exception
             ' Fields filled before an error keep their values.
             MessageBox.Show(ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            DatabaseModule.Command.Dispose()
         End Try
     End Sub
 
