@@ -54,8 +54,8 @@ Partial Public Class frmReceivedDetail
         ' here.
         bytNumber = CByte(Holder23.Apply(SelfHolder134.Invoke(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119748)), ResourceReader.ReadInt32(119752)))))
         DatabaseModule.SqlText = StringTable2.GetString(130364)
-        ' The result is the year part followed by the database counter, formatted to bytNumber.
-        Return DayHolder.Apply(strYear, Formatter.Apply(DayHolder.Apply(StringTable2.GetString(19502), SlotHolder009.Apply(SlotHolder084.Invoke(_database, DatabaseModule.SqlText))), bytNumber))
+        ' The result is the prefix and the year part followed by the database counter, formatted to bytNumber.
+        Return DayHolder.Apply(DayHolder.Apply(strPrefix, strYear), Formatter.Apply(DayHolder.Apply(StringTable2.GetString(19502), SlotHolder009.Apply(SlotHolder084.Invoke(_database, DatabaseModule.SqlText))), bytNumber))
     End Function
     Private Function GetStatusCode() As Byte
         If BatchHolder2.Invoke(chkTemplate) Then
