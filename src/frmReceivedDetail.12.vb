@@ -13,7 +13,7 @@ Partial Public Class frmReceivedDetail
 
             Dim answer As DialogResult = SelfHolder112.Execute(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
 
-            LabelPrinter2.Invoke(lblStatus, lblSaved)
+            LabelPrinter2.Invoke(lblStatus, lblNotSaved)
         Else
             ' The grid is checked only when the received number passes. A failing number shows its
             ' own message and skips this check.
@@ -24,7 +24,7 @@ Partial Public Class frmReceivedDetail
                 Dim focused As Boolean = Holder043.Invoke(txtItemSearch)
 
             Else
-                LabelPrinter2.Invoke(lblStatus, lblNotSaved)
+                LabelPrinter2.Invoke(lblStatus, lblSaved)
 
             End If
         End If
