@@ -15,7 +15,7 @@ Partial Public Class frmReceivedDetail
         Else
             ' Char.IsNumber also lets through other Unicode numerals, such as superscripts and
             ' fractions, that Char.IsDigit would reject.
-            e.Handled = Not (Char.IsNumber(e.KeyChar))
+            e.Handled = Not (Char.IsNumber(e.KeyChar) OrElse Asc(e.KeyChar) = 8)
         End If
     End Sub
 
@@ -46,10 +46,10 @@ Partial Public Class frmReceivedDetail
             MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Switches to the cover-page tab so the focused field is visible when the check fails.
             tabMain.SelectedTab = tabCoverPage
-            txtCoverName.Focus()
+            txtCoverCustomer.Focus()
         ElseIf cboCoverType.SelectedIndex = -1 Then
             MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            cboCoverLayout.Focus()
+            cboCoverType.Focus()
         Else
             Try
                 arcover = GetCoverPage()
