@@ -20,6 +20,7 @@ Partial Public Class frmReceivedDetail
         _Cmd.Connection = DatabaseModule.Connection
         _Cmd.CommandText = DatabaseModule.SqlText
         DatabaseModule.Reader = _Cmd.ExecuteReader()
+        Try
         ' The row count is taken before anything is added, so it becomes the index of the row
         ' appended below.
         _NewRow = grid_tech.RowCount
@@ -89,8 +90,10 @@ Partial Public Class frmReceivedDetail
 
         ' Reader is shared module state, so it must be closed before another query can use the
         ' connection.
-        DatabaseModule.Reader.Close()
-        _Cmd.Dispose()
+        Finally
+            DatabaseModule.Reader.Close()
+            _Cmd.Dispose()
+        End Try
         txtRec.Text = ""
         txtRec.Focus()
         Return _Ok
