@@ -26,8 +26,8 @@ Partial Public Class frmReceivedDetail
                         If result = Windows.Forms.DialogResult.OK Then
                             ' The empty first branch means deleteRow runs only when none of these
                             ' three conditions holds; otherwise a confirmed delete does nothing.
-                            If productName = "" Or grvItem.RowCount - DevExpress.XtraGrid.GridControl.NewItemRowHandle <= 0 _
-                                Or grvItem.GetRowHandle(grvItem.RowCount - DevExpress.XtraGrid.GridControl.NewItemRowHandle) - 1 = _
+                            If productName = "" Or grvItem.RowCount <= 0 _
+                                Or DevExpress.XtraGrid.GridControl.NewItemRowHandle = _
                                 grvItem.FocusedRowHandle Then
                             Else
                                 Call deleteRow(productId, productName)
