@@ -16,7 +16,7 @@ Partial Class frmReceivedMain
         col.FieldName = "ID"
         ' Every column here is unbound, so its values must be supplied by the form rather than
         ' read from a data source field of the same name.
-        col.UnboundType = DevExpress.Data.UnboundColumnType.Boolean
+        col.UnboundType = DevExpress.Data.UnboundColumnType.Integer
         col.Visible = True
         col.VisibleIndex = 0
 
