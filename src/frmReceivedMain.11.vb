@@ -66,6 +66,7 @@ Partial Public Class frmReceivedMain
         If flag Then Holder081.Invoke(DatabaseModule.Connection)
         DatabaseModule.Command = JuniperHolder.Call(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+        Try
         ' rowCount counts every record the reader returns, not only the rows added to the table. A
         ' record rejected by the check below still raises the shown count.
         rowCount = ResourceReader.ReadInt32(124272)
@@ -92,8 +93,10 @@ Partial Public Class frmReceivedMain
         End While
         ' The reader and the command are released before the controls are updated. The form's
         ' state is therefore reset only after the whole query has finished.
-        ReaderCloser.Invoke(DatabaseModule.Reader)
-        SlotHolder062.Invoke(DatabaseModule.Command)
+        Finally
+            ReaderCloser.Invoke(DatabaseModule.Reader)
+            SlotHolder062.Invoke(DatabaseModule.Command)
+        End Try
         ' The search text is cleared so that no earlier filter text stays in the box over the
         ' freshly loaded rows.
         SlotHolder075.Invoke(txtSearch, "")
