@@ -109,6 +109,7 @@ Partial Public Class frmReceivedMain
         Dim skip As Boolean = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124436)
         If Not skip Then
             ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124440) <> 0)
+            Try
             saveDialog = SelfHolder002.Run()
             ReorderRules.Invoke(saveDialog, StringTable2.GetString(33925))
             ProtectedSelfHolder053.Invoke(saveDialog, StringTable2.GetString(33968))
@@ -126,8 +127,13 @@ Partial Public Class frmReceivedMain
                 BellHolder.Invoke(printLink, Me.gcDetails)
                 SlotHolder121.Invoke(printLink)
                 ProtectedSelfHolder071.Invoke(Holder1252.Invoke(printLink), AuditHolder.Invoke(saveDialog))
+                printLink.Dispose()
+                printSystem.Dispose()
                 Dim openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
             End If
+            Catch ex As Exception
+                Dim errorResult As DialogResult = SelfHolder112.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+            End Try
             ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124456) <> 0)
         End If
     End Sub
