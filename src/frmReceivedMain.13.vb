@@ -55,6 +55,7 @@ Partial Public Class frmReceivedMain
         ' Command and Reader live in the shared DatabaseModule, so this overwrites whatever
         ' another caller left there.
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+        Try
         rowCount = ResourceReader.ReadInt32(124564)
 
         ' rowCount goes up for every record read, including those the inner check skips, so
@@ -74,8 +75,10 @@ Partial Public Class frmReceivedMain
         End While
 
         ' The reader is released before the command it came from.
-        ReaderCloser.Invoke(DatabaseModule.Reader)
-        SlotHolder062.Invoke(DatabaseModule.Command)
+        Finally
+            ReaderCloser.Invoke(DatabaseModule.Reader)
+            SlotHolder062.Invoke(DatabaseModule.Command)
+        End Try
         SlotHolder075.Invoke(txtSearch, "")
         Holder043.Invoke(txtSearch)
         ModuleHolder.Invoke(lblCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
