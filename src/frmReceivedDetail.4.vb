@@ -24,6 +24,7 @@ Partial Public Class frmReceivedDetail
         Holder49.Invoke(cmd, DatabaseModule.Connection)
         StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+        Try
         newRowIndex = KestrelHolder.GetLimit(dgvReceived)
         InstanceHolder109.Invoke(DatabaseModule.Reader)
         cond = RavenHolder.Invoke(DatabaseModule.Reader)
@@ -102,8 +103,10 @@ Partial Public Class frmReceivedDetail
                 result = ResourceReader.ReadInt32(117392) <> 0
             End If
         End If
-        ReaderCloser.Invoke(DatabaseModule.Reader)
-        SlotHolder062.Invoke(cmd)
+        Finally
+            ReaderCloser.Invoke(DatabaseModule.Reader)
+            SlotHolder062.Invoke(cmd)
+        End Try
         SlotHolder075.Invoke(ctlProgress, "")
         Holder043.Invoke(ctlProgress)
         Return result
