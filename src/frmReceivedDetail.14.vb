@@ -136,6 +136,7 @@ Partial Public Class frmReceivedDetail
         AppFlags.sFirstEntry = True
         Dim objSup As New frmSupplier
         Dim _response As DialogResult = objSup.ShowDialog()
+        objSup.Dispose()
         ' Len already passes any non-empty value, so a whitespace-only name still loads details.
         ' The second test adds no further case.
         If Len(DatabaseModule.UserName) > 0 Or (Trim(DatabaseModule.UserName) = "") = False Then
