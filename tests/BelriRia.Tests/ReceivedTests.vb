@@ -176,9 +176,24 @@ Public Class ReceivedTests
     <InlineData("7"c, False)>
     <InlineData("a"c, True)>
     <InlineData("."c, True)>
+    <InlineData(ControlChars.Back, False)>
     Public Sub ThePostCodeBoxTakesDigitsOnly(key As Char, refused As Boolean)
         Using entry As New frmReceivedDetail()
             Assert.Equal(refused, WindowActions.KeyPress(entry.txtCusPostCode, key).Handled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveShowsNotSavedWithoutAReceivedNumberAndSavedWithOne()
+        Using entry As New frmReceivedDetail(), answers As New ModalAnswers()
+            entry.txtReceivedID.Text = ""
+            WindowActions.Raise(entry.btnSave, "OnClick", EventArgs.Empty)
+            Assert.Same(entry.tabItemNotSaved, entry.lblStatus.SelectedTab)
+
+            entry.txtReceivedID.Text = "R1"
+            entry.dgvData.Rows.Add()
+            WindowActions.Raise(entry.btnSave, "OnClick", EventArgs.Empty)
+            Assert.Same(entry.tabItemSaved, entry.lblStatus.SelectedTab)
         End Using
     End Sub
 
