@@ -112,6 +112,19 @@ Public Class QuotationTests
     End Sub
 
     <Fact>
+    Public Sub DeleteOfAQuotationWhoseNumberCannotBeReadShowsTheErrorAndKeepsIt()
+        Dim list As frmQuotationMain = OpenQuotationList(1)
+        AppFlags.IsQuietMode = False
+
+        ' The list's number column is named by a hidden string, so the number reads as nothing.
+        MainWindowSession.Click(list.ButtonItem6)
+
+        Assert.Single(_session.Messages.Shown)
+        Assert.Equal(1, list.QuotationGridView.RowCount)
+        Assert.Equal(1, _db.Exec_Count("Select Count(ID) From QOTHD"))
+    End Sub
+
+    <Fact>
     Public Sub ExportAndPrintAskForTheFileOnTheListsToolbar()
         Dim list As frmQuotationMain = OpenQuotationList(1)
         Using answers As New ModalAnswers(False)
