@@ -33,6 +33,13 @@ Public Class BillTests
         Assert.Equal("gdn_invoice_dtl", RecordStore.Defaults.InvoiceTable)
     End Sub
 
+    <Fact>
+    Public Sub TheBillListKeepsItsCurrencyColumnHidden()
+        Dim list As frmInvBillMain = OpenBillList()
+
+        Assert.False(list.GridView1.Columns.ColumnByFieldName("Currency").Visible)
+    End Sub
+
     ''' <summary>
     ''' Opens a bill from the list with the keypad's plus key. The list's own query is a hidden
     ''' string, so the list stays empty, as it does in the running program.
@@ -54,6 +61,13 @@ Public Class BillTests
         Assert.Equal(-1, bill.ddlInwardOutward.SelectedIndex)
         Assert.Equal(Today.AddDays(30), bill.dtpDueDate.Value)
         Assert.True(bill.BtnDelete.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ANewBillShowsTheDaysToItsDefaultDueDate()
+        Dim bill As frmInvBillDetail = OpenBillFromTheList()
+
+        Assert.Equal("30", bill.txtDueDays.Text)
     End Sub
 
     ''' <summary>
