@@ -34,6 +34,7 @@ Partial Public Class arReceiptForm5Layer
                 ' the product's logo file name.
                 condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If condition Then
+                    InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Apply(picLogo, ResourceReader.ReadInt32(221484) <> 0)
                     RouteHolder.Apply(picLogo)
                 Else
