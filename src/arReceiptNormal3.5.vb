@@ -48,6 +48,7 @@ Partial Public Class arReceiptNormal3
                 ' tried, with LogoImageHolder.LogoImage as the last fallback.
                 condition = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If condition Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(233764) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
