@@ -133,6 +133,7 @@ Partial Public Class arReceiptTaxA403
                 AssetHolder2.Invoke(Me.picLogo)
             Else
                 If SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
+                    InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(252576) <> 0)
                     RouteHolder.Invoke(Me.picLogo)
                 Else
