@@ -148,6 +148,7 @@ Partial Public Class arReceiptTaxA404
 				AssetHolder2.Apply(picLogo)
 			Else
 				If SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
+					InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
 					Holder009.Apply(picLogo, ResourceReader.ReadInt32(256992) <> 0)
 					RouteHolder.Apply(picLogo)
 				Else
