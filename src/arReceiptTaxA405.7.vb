@@ -153,6 +153,7 @@ Partial Public Class arReceiptTaxA405
             Else
                 check = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If check Then
+                    InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Apply(picLogo, ResourceReader.ReadInt32(260664) <> 0)
                     RouteHolder.Apply(picLogo)
                 Else
