@@ -98,6 +98,7 @@ Partial Public Class arReceiptTaxA410
             Else
                 check = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If check Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(277388) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
