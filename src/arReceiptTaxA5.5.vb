@@ -114,6 +114,7 @@ Partial Public Class arReceiptTaxA5
                 ' 295691, then LogoImageHolder.LogoImage.
                 check = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If check Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(281188) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
