@@ -105,6 +105,7 @@ Partial Public Class arReceiptA408
             Else
                 condition2 = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If condition2 Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(211556) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
