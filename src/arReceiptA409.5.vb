@@ -4,6 +4,10 @@ Imports Support
 Partial Public Class arReceiptA409
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+    Private defaultLogoImage As Image
+
     ''' <summary>
     ''' Everything comes from frmInvoiceDetail and RecordStore.Product at the moment this runs.
     ''' Form edits made afterwards do not reach the report until it runs again.
@@ -80,11 +84,14 @@ Partial Public Class arReceiptA409
                 ' Image.FromFile keeps the file locked while the image is alive. It also
                 ' throws if the file is not a readable image, so the existence check alone
                 ' does not guarantee success.
-                PictureLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                PictureLogo.Image = logoImage
                 PictureLogo.Visible = ResourceReader.ReadInt32(215644) <> 0
                 AssetHolder2.Invoke(PictureLogo)
             Else
                 If File.Exists(DatabaseModule.MessageText & StringTable2.GetString(295691)) Then
+                    If defaultLogoImage Is Nothing Then defaultLogoImage = Image.FromFile(DatabaseModule.MessageText & StringTable2.GetString(295691))
+                    PictureLogo.Image = defaultLogoImage
                     PictureLogo.Visible = ResourceReader.ReadInt32(215648) <> 0
                     RouteHolder.Invoke(PictureLogo)
                 Else
@@ -101,7 +108,8 @@ Partial Public Class arReceiptA409
             End If
         Else
             If File.Exists(DatabaseModule.MessageText & StringTable2.GetString(295691)) Then
-                PictureLogo.Image = Image.FromFile(DatabaseModule.MessageText & StringTable2.GetString(295691))
+                If defaultLogoImage Is Nothing Then defaultLogoImage = Image.FromFile(DatabaseModule.MessageText & StringTable2.GetString(295691))
+                PictureLogo.Image = defaultLogoImage
                 PictureLogo.Visible = ResourceReader.ReadInt32(215672) <> 0
                 RouteHolder.Invoke(PictureLogo)
             Else
