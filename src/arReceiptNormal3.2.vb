@@ -34,7 +34,7 @@ Partial Public Class arReceiptNormal3
 		Dim c As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.GetPageSettings(Me)
 		' All four margins are set on the settings read at the top, before the paper branch runs.
 		Support.FlightHolder.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233608)))
-		Support.CreditNotes.Apply(Support.GridHolder.GetMargins(c), Support.ConstantTable.ReadSingle(233612))
+		Support.CreditNotes.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233612)))
 		Support.CassiaHolder.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233616)))
 		Support.ProtectedSelfHolder019.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233620)))
 		Support.ContextMenu.SetOrientation(c, CType(Support.ConstantTable.ReadInt32(233624), DataDynamics.ActiveReports.Document.PageOrientation))
