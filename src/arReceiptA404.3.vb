@@ -35,8 +35,7 @@ Partial Public Class arReceiptA404
 
         ' Every margin and page call below writes to the same settings object fetched above.
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197820)))
-        ' Unlike the neighbouring margin values, this one is applied without ConvertUnits.
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.ResourceReader.ReadSingle(197824))
+        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197824)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197828)))
         Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197832)))
         Support.ContextMenu.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197836), DataDynamics.ActiveReports.Document.PageOrientation))
