@@ -72,9 +72,7 @@ Partial Public Class arReceiptA405
     Private Sub OnReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
         Dim c As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201056)))
-        ' This value is passed as read, without the InstanceHolder108.Apply step the three
-        ' neighbouring settings use.
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(c), Support.ResourceReader.ReadSingle(201060))
+        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201060)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201064)))
         Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201068)))
         Support.ContextMenu.Invoke(c, Support.ResourceReader.ReadInt32(201072))
