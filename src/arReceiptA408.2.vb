@@ -67,9 +67,9 @@ Partial Public Class arReceiptA408
     Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim pstSetting As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         ' These four calls set the page margins on the same margins object taken from pstSetting;
-        ' three values pass through ConvertUnit first.
+        ' each value passes through ConvertUnit first.
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211312)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(pstSetting), Support.ResourceReader.ReadSingle(211316))
+        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211316)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211320)))
         Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211324)))
         ' Orientation is set before the paper kind so that each run starts from the same layout.
