@@ -32,7 +32,7 @@ Partial Public Class arReceiptA409
     Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim ps As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
         FlightHolder.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215316)))
-        CreditNotes.Invoke(GridHolder.Invoke(ps), ResourceReader.ReadSingle(215320))
+        CreditNotes.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215320)))
         CassiaHolder.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215324)))
         ProtectedSelfHolder019.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215328)))
         ' CType to an enum does not check the value, so an integer outside PageOrientation is
