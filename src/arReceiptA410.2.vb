@@ -41,8 +41,7 @@ Partial Public Class arReceiptA410
         Dim x As DataDynamics.ActiveReports.PageSettings
         x = Support.VervainHolder.Invoke(Me)
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219564)))
-        ' Unlike the other three values, this one is passed as read, without ToReportUnits.
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(x), Support.ResourceReader.ReadSingle(219568))
+        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219568)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219572)))
         Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219576)))
         Support.ContextMenu.Invoke(x, CType(Support.ResourceReader.ReadInt32(219580), DataDynamics.ActiveReports.Document.PageOrientation))
