@@ -72,7 +72,7 @@ Partial Public Class arReceiptForm6Layer
         'LAYOUT DECLARAIONS-START
         Dim settings As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
         FlightHolder.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222812)))
-        CreditNotes.Invoke(GridHolder.Invoke(settings), ResourceReader.ReadSingle(222816))
+        CreditNotes.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222816)))
         ' Both parts are passed through ConvertUnits before adding, so they share one unit. With a
         ' HeightAdjustment of zero only the base value remains. CSng narrows the Double quotient
         ' to Single.
