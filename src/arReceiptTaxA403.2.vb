@@ -31,10 +31,10 @@ Partial Public Class arReceiptTaxA403
 
     Private Sub ConfigurePage(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
-        ' The four margin values are read from the constant table. All but the second go
-        ' through InstanceHolder108.Apply before being set.
+        ' The four margin values are read from the constant table. Each goes through
+        ' InstanceHolder108.Apply before being set.
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252028)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.ConstantTable.ReadSingle(252032))
+        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252032)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252036)))
         Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252040)))
         ' The stored integer is cast straight to PageOrientation, so it must be a defined
