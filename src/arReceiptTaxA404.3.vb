@@ -37,10 +37,9 @@ Partial Public Class arReceiptTaxA404
     Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim objPageSettings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
 
-        ' Three of the four values on this settings object go through Scale; the one on the next
-        ' line is passed unscaled.
+        ' All four values on this settings object go through Scale.
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256448)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.ConstantTable.ReadSingle(256452))
+        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256452)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256456)))
         Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256460)))
         ' Orientation is set before the paper kind, for every page format.
