@@ -78,9 +78,7 @@ Partial Public Class arReceiptTaxA408
         ' Each call takes GridHolder of the same layout object, so all four settings land on the
         ' layout fetched above.
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270116)))
-        ' This value goes in as the raw single, unlike its neighbours, which pass through Convert
-        ' first.
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(layout), Support.ConstantTable.ReadSingle(270120))
+        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270120)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270124)))
         Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270128)))
         Support.ContextMenu.Invoke(layout, Support.ConstantTable.GetValue(270132))
