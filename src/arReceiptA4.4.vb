@@ -6,6 +6,9 @@ Imports Support
 Partial Public Class arReceiptA4
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+
     ''' <summary>
     ''' Fills the receipt detail from the open invoice screen, formatting every amount with one
     ''' shared number format from the string table.
@@ -142,7 +145,8 @@ Partial Public Class arReceiptA4
                         ' Loads only when the logo option is on and the file exists under the
                         ' folder prefix. Image.FromFile keeps the file open while the image is in
                         ' use.
-                        Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                        If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                        Me.picLogo.Image = logoImage
                         Me.picLogo.Visible = ResourceReader.ReadInt32(181924) <> 0
                     Else
                         Me.picLogo.Visible = ResourceReader.ReadInt32(181928) <> 0
@@ -155,12 +159,16 @@ Partial Public Class arReceiptA4
                 If RecordStore.Defaults.ShowPrintDate Then
                     If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
                         Me.lblPrintDate.Text = Format(frmInvoiceDetail.dtpPrintDate.Value, StringTable2.GetString(22572))
+                        Dim oldPrintDateFont As Font = Me.lblPrintDate.Font
                         Me.lblPrintDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(181936))
+                        If oldPrintDateFont IsNot Nothing Then oldPrintDateFont.Dispose()
                     End If
                 End If
                 If ReportContext.ActiveDocument.InvoiceDetail._dateInvoiceCheckBox.Checked Then
                     Me.lblPrintDate2.Text = Format(frmInvoiceDetail.dtpPrintDate.Value, StringTable2.GetString(22572))
+                    Dim oldPrintDate2Font As Font = Me.lblPrintDate2.Font
                     Me.lblPrintDate2.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(181940))
+                    If oldPrintDate2Font IsNot Nothing Then oldPrintDate2Font.Dispose()
                 End If
             End With
         End If
