@@ -5,6 +5,10 @@ Imports Support
 Partial Public Class arReceiptA404
     Inherits ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+    Private signatureImage As Image
+
     ''' <summary>
     ''' Fills the receipt from the invoice detail screen of the active document. The title,
     ''' "received from" and footer lines at the end run in both branches, so they are filled even
@@ -125,7 +129,8 @@ Partial Public Class arReceiptA404
                 ' File.Exists check keeps Image.FromFile from throwing on a missing file. The
                 ' loaded file stays locked while the image is alive.
                 If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
-                    Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
+                    If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
+                    Me.picLogo.Image = logoImage
                     Me.picLogo.Visible = ResourceReader.ReadInt32(198048) <> 0
                 Else
                     Me.picLogo.Visible = ResourceReader.ReadInt32(198052) <> 0
@@ -136,7 +141,8 @@ Partial Public Class arReceiptA404
 
             If RecordStore.Product.ShowSignature Then
                 If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile) Then
-                    Me.picSignature.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile)
+                    If signatureImage Is Nothing Then signatureImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.SignatureFile)
+                    Me.picSignature.Image = signatureImage
                     Me.picSignature.Visible = ResourceReader.ReadInt32(198060) <> 0
                 Else
                     Me.picSignature.Visible = ResourceReader.ReadInt32(198064) <> 0
@@ -150,13 +156,17 @@ Partial Public Class arReceiptA404
                 ' its flag is on.
                 If Trim(RecordStore.Defaults.Header1) <> "" Then
                     Me.lblHeader1.Text = StringTable2.GetString(303845) & RecordStore.Defaults.Header1 & StringTable2.GetString(24774)
+                    Dim oldHeader1Font As Font = Me.lblHeader1.Font
                     Me.lblHeader1.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198084))
+                    If oldHeader1Font IsNot Nothing Then oldHeader1Font.Dispose()
                 End If
             End If
 
             If RecordStore.Defaults.ShowHeader2 Then
                 Me.lblHeader2.Text = StringTable2.GetString(303845) & RecordStore.Defaults.Header2 & StringTable2.GetString(24774)
+                Dim oldHeader2Font As Font = Me.lblHeader2.Font
                 Me.lblHeader2.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198088))
+                If oldHeader2Font IsNot Nothing Then oldHeader2Font.Dispose()
             End If
 
             ' txtDateNow needs both the default setting and the form checkbox. TxtDateData below
@@ -164,13 +174,17 @@ Partial Public Class arReceiptA404
             If RecordStore.Defaults.ShowDate Then
                 If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
                     Me.txtDateNow.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
+                    Dim oldDateNowFont As Font = Me.txtDateNow.Font
                     Me.txtDateNow.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198092))
+                    If oldDateNowFont IsNot Nothing Then oldDateNowFont.Dispose()
                 End If
             End If
 
             If ReportContext.ActiveDocument.InvoiceDetail.chkShowDate.Checked Then
                 Me.TxtDateData.Text = Format(ReportContext.ActiveDocument.InvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
+                Dim oldDateDataFont As Font = Me.TxtDateData.Font
                 Me.TxtDateData.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(198096))
+                If oldDateDataFont IsNot Nothing Then oldDateDataFont.Dispose()
             End If
             FI = Nothing
         End If
