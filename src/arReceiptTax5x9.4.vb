@@ -4,6 +4,9 @@ Imports Support
 Partial Public Class arReceiptTax5x9
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+
     Private Sub PopulateReceiptTaxFields(sender As Object, e As EventArgs) Handles FooterBand.Format
         ' Without an invoice number only the figures and reference are cleared; the discount
         ' label, remarks and payment fields keep whatever they last held.
@@ -116,7 +119,8 @@ Partial Public Class arReceiptTax5x9
             ' the prefix must end with one. Image.FromFile keeps the file open until the image is
             ' disposed.
             If File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName) Then
-                Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName)
+                If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFileName)
+                Me.picLogo.Image = logoImage
                 Me.picLogo.Visible = ResourceReader.ReadInt32(237076) <> 0
             Else
                 Me.picLogo.Visible = ResourceReader.ReadInt32(237080) <> 0
@@ -131,13 +135,17 @@ Partial Public Class arReceiptTax5x9
             If CBool(ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance) Then
                 ' CDbl throws if the previous balance is empty or not numeric.
                 Me.txtPreviousDue.Text = Format(CDbl(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
+                Dim oldPreviousDueFont As Font = Me.txtPreviousDue.Font
                 Me.txtPreviousDue.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(237088))
+                If oldPreviousDueFont IsNot Nothing Then oldPreviousDueFont.Dispose()
             End If
         End If
 
         If CBool(ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance) Then
             Me.txtPreviousBalance.Text = Format(CDbl(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
+            Dim oldPreviousBalanceFont As Font = Me.txtPreviousBalance.Font
             Me.txtPreviousBalance.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(237092))
+            If oldPreviousBalanceFont IsNot Nothing Then oldPreviousBalanceFont.Dispose()
         End If
 
         ' Only the label prefix depends on the invoice type; the customer name is always taken
