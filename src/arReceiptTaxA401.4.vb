@@ -4,6 +4,10 @@ Imports Support
 Partial Public Class arReceiptTaxA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+    Private secondLogoImage As Image
+
     Private Sub LoadTaxReceiptRows(ByVal sender As Object, ByVal e As EventArgs) Handles _pageFooter1.Format
         Dim frm As frmInvoiceDetail
         Dim intTaxType As Integer
@@ -35,10 +39,10 @@ Partial Public Class arReceiptTaxA401
                 txtTax.Text = Format(CDbl(frm.txtTax.Text), StringTable2.GetString(9062))
                 txtOtherTax.Text = Format(CDbl(frm.txtOtherTaxAmount.Text), StringTable2.GetString(9062))
                 If frm.cboTaxType.SelectedIndex = ResourceReader.ReadInt32(244696) Then
-                    txtNetAmount.Text = Format(CDbl(frm.txtGrossAmount.Text) - CDbl(txtDiscount.Text) - CDbl(txtTax.Text) - CDbl(txtOtherTax.Text), StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(txtGrossAmount.Text) - CDbl(txtDiscount.Text) - CDbl(txtTax.Text) - CDbl(txtOtherTax.Text), StringTable2.GetString(9062))
                 Else
                     ' Other tax is not subtracted here, so the same figures give 750.
-                    txtNetAmount.Text = Format(CDbl(frm.txtGrossAmount.Text) - CDbl(txtDiscount.Text) - CDbl(txtTax.Text), StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(txtGrossAmount.Text) - CDbl(txtDiscount.Text) - CDbl(txtTax.Text), StringTable2.GetString(9062))
                 End If
                 txtTotal.Text = Format(CDbl(frm.txtTotal.Text), StringTable2.GetString(9062))
                 ' Reads back the formatted total with CDbl and CStr, so the words come from
@@ -68,7 +72,8 @@ Partial Public Class arReceiptTaxA401
                 If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
                     ' Image.FromFile keeps the file open while the image is in use. The path
                     ' is the MessageText prefix joined to the file name.
-                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    picLogo.Image = logoImage
                     picLogo.Visible = ResourceReader.ReadInt32(244700) <> 0
                 Else
                     picLogo.Visible = ResourceReader.ReadInt32(244704) <> 0
@@ -79,7 +84,8 @@ Partial Public Class arReceiptTaxA401
 
             If RecordStore.Product.ShowSecondLogo Then
                 If File.Exists(DatabaseModule.MessageText & RecordStore.Product.SecondLogoFile) Then
-                    picSecondLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SecondLogoFile)
+                    If secondLogoImage Is Nothing Then secondLogoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SecondLogoFile)
+                    picSecondLogo.Image = secondLogoImage
                     picSecondLogo.Visible = ResourceReader.ReadInt32(244712) <> 0
                 Else
                     picSecondLogo.Visible = ResourceReader.ReadInt32(244716) <> 0
@@ -92,20 +98,26 @@ Partial Public Class arReceiptTaxA401
                 ' A blank caption leaves lblCaption as it was rather than clearing it.
                 If (Trim(RecordStore.Product.CaptionText) = "") = False Then
                     lblCaption.Text = StringTable2.GetString(303845) & RecordStore.Product.CaptionText & StringTable2.GetString(24774)
+                    Dim oldCaptionFont As Font = lblCaption.Font
                     lblCaption.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(244736))
+                    If oldCaptionFont IsNot Nothing Then oldCaptionFont.Dispose()
                 End If
             End If
 
             If RecordStore.Product.ShowLegend Then
                 lblLegend.Text = StringTable2.GetString(303845) & RecordStore.Product.LegendText & StringTable2.GetString(24774)
+                Dim oldLegendFont As Font = lblLegend.Font
                 lblLegend.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(244740))
+                If oldLegendFont IsNot Nothing Then oldLegendFont.Dispose()
             End If
 
             If RecordStore.Product.ShowDate Then
                 ' The date needs both the product setting and the form checkbox.
                 If frmInvoiceDetail.chkShowDate.Checked Then
                     lblDate.Text = Format(frmInvoiceDetail.dtpDate.Value, StringTable2.GetString(22572))
+                    Dim oldDateFont As Font = lblDate.Font
                     lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(244744))
+                    If oldDateFont IsNot Nothing Then oldDateFont.Dispose()
                 End If
             End If
             frm = Nothing
