@@ -4,6 +4,10 @@ Imports Support
 Partial Public Class arReceiptTaxA403
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+    Private stampImage As Image
+
     Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
 
         Dim objSalesInv As frmInvoiceDetail, objInv As frmInvoiceDetail, intDocumentType As Integer, _
@@ -44,11 +48,11 @@ Partial Public Class arReceiptTaxA403
                     ' The net amount parses back the texts just formatted above, not the form's
                     ' raw values, so the format must give text that CDbl can read again. For
                     ' example, total 1000, withholding 15, stamp 0.6 and discount 50 give 934.4.
-                    txtNetAmount.Text = Format(CDbl(objInv.txtTotal.Text) - CDbl(txtWithholding.Text) - CDbl(txtStamp.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(txtTotal.Text) - CDbl(txtWithholding.Text) - CDbl(txtStamp.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                 Else
                     ' For every other document type the discount is printed but not subtracted
                     ' from the net amount.
-                    txtNetAmount.Text = Format(CDbl(objInv.txtTotal.Text) - CDbl(txtWithholding.Text) - CDbl(txtStamp.Text), StringTable2.GetString(9062))
+                    txtNetAmount.Text = Format(CDbl(txtTotal.Text) - CDbl(txtWithholding.Text) - CDbl(txtStamp.Text), StringTable2.GetString(9062))
                 End If
                 txtAmountPaid.Text = Format(CDbl(objInv.txtAmountPaid.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted paid amount, so any rounding done by the
@@ -127,7 +131,8 @@ Partial Public Class arReceiptTaxA403
                 If blShow Then
                     ' Image.FromFile keeps the file locked while the image is alive. The existence
                     ' check does not guard against a file that is present but not a valid image.
-                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                    picLogo.Image = logoImage
                     picLogo.Visible = ResourceReader.ReadInt32(252260) <> 0
                 Else
                     picLogo.Visible = ResourceReader.ReadInt32(252264) <> 0
@@ -140,7 +145,8 @@ Partial Public Class arReceiptTaxA403
             If blShow Then
                 blTest = File.Exists(DatabaseModule.MessageText & RecordStore.Product.StampFile)
                 If blTest Then
-                    picStamp.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.StampFile)
+                    If stampImage Is Nothing Then stampImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.StampFile)
+                    picStamp.Image = stampImage
                     picStamp.Visible = ResourceReader.ReadInt32(252272) <> 0
                 Else
                     picStamp.Visible = ResourceReader.ReadInt32(252276) <> 0
@@ -155,14 +161,18 @@ Partial Public Class arReceiptTaxA403
                 blTest = If(String.Compare(Trim(RecordStore.Product.BankAccount), "", ResourceReader.ReadInt32(252284) <> 0) = ResourceReader.ReadInt32(252288), 1, 0) = ResourceReader.ReadInt32(252292)
                 If blTest Then
                     lblBankAccount.Text = StringTable2.GetString(303845) & RecordStore.Product.BankAccount & StringTable2.GetString(24774)
+                    Dim oldBankAccountFont As Font = lblBankAccount.Font
                     lblBankAccount.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252296))
+                    If oldBankAccountFont IsNot Nothing Then oldBankAccountFont.Dispose()
                 End If
             End If
 
             blShow = RecordStore.Product.ShowTaxNumber
             If blShow Then
                 lblTaxNumber.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
+                Dim oldTaxNumberFont As Font = lblTaxNumber.Font
                 lblTaxNumber.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252300))
+                If oldTaxNumberFont IsNot Nothing Then oldTaxNumberFont.Dispose()
             End If
 
             blShow = RecordStore.Product.ShowReceiptDate
@@ -171,7 +181,9 @@ Partial Public Class arReceiptTaxA403
                 blTest = ReportContext.ActiveDocument.InvoiceForm.chkPrintDate.Checked
                 If blTest Then
                     lblDate.Text = Format(ReportContext.ActiveDocument.InvoiceForm.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                    Dim oldDateFont As Font = lblDate.Font
                     lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252304))
+                    If oldDateFont IsNot Nothing Then oldDateFont.Dispose()
                 End If
             End If
 
@@ -179,7 +191,9 @@ Partial Public Class arReceiptTaxA403
             blShow = ReportContext.ActiveDocument.InvoiceForm.chkPrintDate.Checked
             If blShow Then
                 lblDateCopy.Text = Format(ReportContext.ActiveDocument.InvoiceForm.dtpReceiptDate.Value, StringTable2.GetString(22572))
+                Dim oldDateCopyFont As Font = lblDateCopy.Font
                 lblDateCopy.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(252308))
+                If oldDateCopyFont IsNot Nothing Then oldDateCopyFont.Dispose()
             End If
             objInv = InvoiceDetailFormHolder.Form
         End If
