@@ -5,6 +5,10 @@ Imports Support
 
 Partial Public Class arReceiptTaxA407
     Inherits DataDynamics.ActiveReports.ActiveReport
+
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+
     Private Sub HandleReportStart(sender As Object, e As EventArgs) Handles ReportPageFooter.Format
         ' With no invoice id, only the amount fields are cleared. The logo, company name and
         ' discount caption keep their designer values.
@@ -66,7 +70,8 @@ Partial Public Class arReceiptTaxA407
                 If RecordStore.Defaults.ShowLogo Then
                     ' Checked first because Image.FromFile throws on a missing file.
                     If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile) Then
-                        Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
+                        If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.LogoFile)
+                        Me.picLogo.Image = logoImage
                         Me.picLogo.Visible = True
                     Else
                         Me.picLogo.Visible = False
@@ -78,7 +83,9 @@ Partial Public Class arReceiptTaxA407
                     ' A blank company name leaves the designer label unchanged.
                     If Trim(RecordStore.Defaults.CompanyName) <> "" Then
                         Me.lblCompanyName.Text = StringTable2.GetString(303845) & RecordStore.Defaults.CompanyName & StringTable2.GetString(24774)
+                        Dim oldCompanyNameFont As Font = Me.lblCompanyName.Font
                         Me.lblCompanyName.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(267140))
+                        If oldCompanyNameFont IsNot Nothing Then oldCompanyNameFont.Dispose()
                     End If
                 End If
             End With
