@@ -33,7 +33,7 @@ Partial Public Class arReceiptA404
                 If .chkUseTaxColumn.Checked Then
                     txtTax.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197900)).Value), Support.StringTable2.GetString(9062))
                 Else
-                    txtTax.Text = CStr(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197904)).Value) * CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197908)).Value) / Support.ResourceReader.ReadDouble(197912) * CDec(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197920)).Value))
+                    txtTax.Text = Format(CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197904)).Value) * CDbl(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197908)).Value) / Support.ResourceReader.ReadDouble(197912) * CDec(.grdItems.Rows(_pageIndex).Cells(Support.ResourceReader.ReadInt32(197920)).Value), Support.StringTable2.GetString(9062))
                 End If
                 ' The tax text is parsed back here, so both tax branches must leave a numeric
                 ' string.
