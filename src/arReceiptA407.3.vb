@@ -27,10 +27,9 @@ Partial Public Class arReceiptA407
                 Else
                     ' Val gives zero for a cell that doesn't start with a number, so that line
                     ' gets zero tax.
-                    txtTax.Text = CStr(CDbl(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208152)).Value) * CDbl(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208156)).Value) / ResourceReader.ReadDouble(208160) * Val(CStr(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208168)).Value)))
+                    txtTax.Text = Format(CDbl(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208152)).Value) * CDbl(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208156)).Value) / ResourceReader.ReadDouble(208160) * Val(CStr(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208168)).Value)), StringTable2.GetString(9062))
                 End If
-                ' Reads back txtTax.Text, so the tax must be filled in first. A computed tax
-                ' is unformatted text and can carry more decimals than the fixed amount.
+                ' Reads back txtTax.Text, so the tax must be filled in first.
                 txtExt.Text = Format(CDbl(.dgvItems.Rows(_rowIndex).Cells(ResourceReader.ReadInt32(208172)).Value) + CDbl(txtTax.Text), StringTable2.GetString(9062))
             End With
             ' Adds the formatted line total, so the running total builds from rounded
