@@ -30,7 +30,7 @@ Partial Public Class arReceiptTaxA404
                 If frmInvoiceDetail.optTaxAmount.Checked Then
                     txtTax.Text = Format(CDbl(.dgvItems.Rows(_rowCounter).Cells(Support.ResourceReader.ReadInt32(256528)).Value), Support.StringTable2.GetString(9062))
                 Else
-                    txtTax.Text = CStr(CDbl(.dgvItems.Rows(_rowCounter).Cells(Support.ResourceReader.ReadInt32(256532)).Value) * CDbl(.dgvItems.Rows(_rowCounter).Cells(Support.ResourceReader.ReadInt32(256536)).Value) / Support.ResourceReader.ReadDouble(256540) * Val(.dgvItems.Rows(_rowCounter).Cells(Support.ResourceReader.ReadInt32(256548)).Value.ToString()))
+                    txtTax.Text = Format(CDbl(.dgvItems.Rows(_rowCounter).Cells(Support.ResourceReader.ReadInt32(256532)).Value) * CDbl(.dgvItems.Rows(_rowCounter).Cells(Support.ResourceReader.ReadInt32(256536)).Value) / Support.ResourceReader.ReadDouble(256540) * Val(.dgvItems.Rows(_rowCounter).Cells(Support.ResourceReader.ReadInt32(256548)).Value.ToString()), Support.StringTable2.GetString(9062))
                 End If
                 ' Parses txtTax.Text back to a number, so both tax branches must fill txtTax
                 ' before this line.
