@@ -50,7 +50,7 @@ Partial Public Class arReceiptTaxA408
 				Else
 					' The tax is calculated from grid cells instead of read from one. CDbl and
 					' CDec throw on non-numeric text or DBNull.
-					Me.txtTax.Text = CStr(CDbl(.dgvItems.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270204)).Value) * CDbl(.dgvItems.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270208)).Value) / ResourceReader.ReadDouble(270212) * CDec(.dgvItems.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270220)).Value))
+					Me.txtTax.Text = Format(CDbl(.dgvItems.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270204)).Value) * CDbl(.dgvItems.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270208)).Value) / ResourceReader.ReadDouble(270212) * CDec(.dgvItems.Rows(_lineCount).Cells(ResourceReader.ReadInt32(270220)).Value), StringTable2.GetString(9062))
 				End If
 
 				' This parses txtTax.Text back, so the tax must be set first.
