@@ -39,9 +39,9 @@ Partial Class arReceiptTaxA5
                     ' Retention is subtracted only when the tax mode index equals the value read
                     ' here. Otherwise it is printed but left out of the net.
                     If .cboTaxMode.SelectedIndex = ResourceReader.ReadInt32(280740) Then
-                        txtNetAmount.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text) - CDbl(txtRetention.Text), StringTable2.GetString(9062))
+                        txtNetAmount.Text = Format(CDbl(txtTotalHT.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text) - CDbl(txtRetention.Text), StringTable2.GetString(9062))
                     Else
-                        txtNetAmount.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text), StringTable2.GetString(9062))
+                        txtNetAmount.Text = Format(CDbl(txtTotalHT.Text) - CDbl(txtDiscount.Text) - CDbl(txtDeposit.Text), StringTable2.GetString(9062))
                     End If
                     txtTotalTTC.Text = Format(CDbl(.txtTotalTTC.Text), StringTable2.GetString(9062))
                     txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtTotalTTC.Text)))
