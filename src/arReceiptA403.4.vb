@@ -54,11 +54,11 @@ Partial Public Class arReceiptA403
                 ' of 720 for that type and 750 for any other.
                 rst = objInvoice.cboReceiptType.SelectedIndex = ResourceReader.ReadInt32(193668)
                 If rst Then
-                    ' Deposit, discount and adjustment are read back from the report fields just
-                    ' formatted, so their format must stay readable by CDbl.
-                    txtBalance.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text) - CDbl(txtAdjustment.Text), StringTable2.GetString(9062))
+                    ' The invoice amount, deposit, discount and adjustment are read back from the
+                    ' report fields just formatted, so their format must stay readable by CDbl.
+                    txtBalance.Text = Format(CDbl(txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text) - CDbl(txtAdjustment.Text), StringTable2.GetString(9062))
                 Else
-                    txtBalance.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
+                    txtBalance.Text = Format(CDbl(txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                 End If
 
                 txtAmountReceived.Text = Format(CDbl(objInvoice.txtAmountReceived.Text), StringTable2.GetString(9062))
