@@ -171,6 +171,31 @@ Public Class ReceiptReportTests
         invoice.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' The A407 and A409 receipts, with the invoice window's title boxes ticked, print the title
+    ''' typed there for the third document type, as for the types after it.
+    ''' </summary>
+    <Fact>
+    Public Sub TheThirdDocumentTypePrintsTheTypedTitle()
+        Dim invoice As frmInvoiceDetail = OpenInvoice()
+        invoice.cmbInvoiceType.Items.AddRange({"Invoice", "Receipt", "Delivery note"})
+        Record.Exception(Sub() invoice.cmbInvoiceType.SelectedIndex = 2)
+        invoice.chkTaxInvoice.Checked = True
+        invoice._headerBillOneCheckBox.Checked = True
+        invoice._headerInvoiceTextBox.Text = "Delivery note"
+        ' The invoice window sets itself as the document printed before it builds a receipt.
+        ReportContext.ActiveDocument.Current = invoice
+        Dim a407 As New arReceiptTaxA407()
+        Dim a409 As New arReceiptTaxA409()
+
+        Record.Exception(Sub() a407.Run())
+        Record.Exception(Sub() a409.Run())
+
+        Assert.Equal("Delivery note", a407.lblDocTitle.Text)
+        Assert.Equal("Delivery note", a409.lblTitle.Text)
+        invoice.Dispose()
+    End Sub
+
     <Theory>
     <InlineData("")>
     <InlineData("2501")>
