@@ -41,6 +41,7 @@ Partial Public Class arCashReceiptTaxA4
                 ' StringTable2 in place of RecordStore.Product.Mode.
                 cond = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If cond Then
+                    InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(picLogo, ResourceReader.ReadInt32(153876) <> 0)
                     RouteHolder.Invoke(picLogo)
                 Else
