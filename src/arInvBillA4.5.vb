@@ -46,6 +46,7 @@ Partial Public Class arInvBillA4
                 ' When the second SlotHolder115 check fails, both fall back to
                 ' LogoImageHolder.LogoImage.
                 If SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
+                    InstanceHolder113.Invoke(Label14, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Invoke(Label14, ResourceReader.ReadInt32(162180) <> 0)
                     RouteHolder.Invoke(Label14)
                 Else
