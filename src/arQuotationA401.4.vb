@@ -41,6 +41,7 @@ Partial Public Class arQuotationA401
                 ' tested instead of the logo file name.
                 condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If condition Then
+                    InstanceHolder113.Run(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Run(picLogo, ResourceReader.ReadInt32(171724) <> 0)
                     RouteHolder.Run(picLogo)
                 Else
