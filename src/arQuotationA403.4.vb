@@ -30,10 +30,10 @@ Partial Public Class arQuotationA403
                 AssetHolder2.Apply(picLogo)
             Else
                 ' With the logo turned off, a second file named in the string table is checked.
-                ' When it passes, only the visibility and placement are set and no image is
-                ' assigned here.
+                ' When it passes, that file is loaded as the logo.
                 flag = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If flag Then
+                    InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
                     Holder009.Apply(picLogo, ResourceReader.ReadInt32(178248) <> 0)
                     RouteHolder.Apply(picLogo)
                 Else
