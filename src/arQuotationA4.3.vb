@@ -8,7 +8,7 @@ Partial Public Class arQuotationA4
 	Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 		Dim settings As DataDynamics.ActiveReports.PageSettings = Me.PageSettings
 		settings.Margins.Bottom = CmToInch(Support.ResourceReader.ReadSingle(168364))
-		settings.Margins.Left = Support.ResourceReader.ReadSingle(168368)
+		settings.Margins.Left = CmToInch(Support.ResourceReader.ReadSingle(168368))
 		settings.Margins.Right = CmToInch(Support.ResourceReader.ReadSingle(168372))
 		settings.Margins.Top = CmToInch(Support.ResourceReader.ReadSingle(168376))
 		settings.Orientation = CType(Support.ResourceReader.ReadInt32(168380), DataDynamics.ActiveReports.Document.PageOrientation)
