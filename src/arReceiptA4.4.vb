@@ -94,7 +94,7 @@ Partial Public Class arReceiptA4
                 Me.txtFooterNote.Text = ""
                 If .chkNarration.Checked Then
                     ' Removes one string table token from the narration and trims the result.
-                    Me.txtNarration.Text = "" & Replace(.txtNarration.Text, StringTable2.GetString(232), "").Trim()
+                    Me.txtNarration.Text = "" & Trim(Replace(.txtNarration.Text, StringTable2.GetString(232), ""))
                 Else
                     Me.txtNarration.Text = ""
                 End If
