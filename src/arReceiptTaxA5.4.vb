@@ -49,7 +49,7 @@ Partial Class arReceiptTaxA5
                     If .chkShowRemarks.Checked Then
                         ' Prefixing "" turns Nothing into an empty string. Every occurrence of the
                         ' looked-up string is removed, then the result is trimmed.
-                        txtRemarks.Text = "" & Replace(.txtRemarks.Text, StringTable2.GetString(232), "").Trim()
+                        txtRemarks.Text = "" & Trim(Replace(.txtRemarks.Text, StringTable2.GetString(232), ""))
                     Else
                         txtRemarks.Text = ""
                     End If
