@@ -3,7 +3,7 @@ Imports DataDynamics.ActiveReports.Export.Pdf
 
 ''' <summary>
 ''' The A5 label report run over the products typed into the barcode window's label list, and
-''' its PDF export.
+''' its PDF export; the quotation's and the receipt's notes as their sections fill them.
 ''' </summary>
 Public Class ReportTests
     Implements IDisposable
@@ -37,6 +37,41 @@ Public Class ReportTests
         Assert.Equal(2, CountOf(pdf, "(Green Tea) Tj"))
         Assert.Equal(1, CountOf(pdf, "(Jasmine Rice) Tj"))
         Assert.Equal(1, CountOf(pdf, "(120.00) Tj"))
+    End Sub
+
+    ''' <summary>Runs a report's handler as its section or start event runs it.</summary>
+    Private Shared Sub RunHandler(ByVal report As Object, ByVal handler As String)
+        report.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(report, New Object() {Nothing, EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub QuotationPrintsTheSecondNoteWhenTheFirstIsEmpty()
+        Dim product As Support.RecordStore.ProductRecord = Support.RecordStore.Product
+        Dim defaults As Support.RecordStore.DefaultsRecord = Support.RecordStore.Defaults
+        Support.RecordStore.Product.Notes = ""
+        Support.RecordStore.Product.Notes2 = "Goods stay ours until paid"
+        Support.RecordStore.Defaults.PrintNotification = True
+        Dim quotation As New arQuotationA402()
+        Try
+            RunHandler(quotation, "PopulateQuotationFields")
+            Assert.Equal("Goods stay ours until paid", quotation.txtEntNoteFirstLine.Text)
+        Finally
+            Support.RecordStore.Product = product
+            Support.RecordStore.Defaults = defaults
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptPrintsAnEmptyNarrationAsBlank()
+        Dim invoice As frmInvoiceDetail = Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail
+        invoice._chkPrintMoney.Checked = False
+        invoice.chkNarration.Checked = True
+        invoice.txtNarration.Text = ""
+        Dim receipt As New arReceiptA4()
+        receipt.txtReceiptId.Text = "7"
+        RunHandler(receipt, "FormatDetailSection")
+        Assert.Equal("", receipt.txtNarration.Text)
+        Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
     End Sub
 
     Private Shared Function CountOf(ByVal text As String, ByVal part As String) As Integer
