@@ -91,13 +91,13 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' Answers the table collections: one row per table or view, TABLE_NAME and TABLE_TYPE.
-        ''' The first restriction, when given, is the table name (matched without regard to case).
+        ''' The third restriction, when given, is the table name (matched without regard to case).
         ''' </summary>
         Public Function GetSchema(ByVal collectionName As String, ByVal restrictionValues As String()) As DataTable
             If Not collectionName.StartsWith("Tables", StringComparison.OrdinalIgnoreCase) Then Throw New ArgumentException("The requested collection (" & collectionName & ") is not defined.")
             If State <> ConnectionState.Open Then Throw New InvalidOperationException("Invalid operation. The connection is closed.")
             Dim name As String = Nothing
-            If restrictionValues IsNot Nothing AndAlso restrictionValues.Length > 0 Then name = restrictionValues(0)
+            If restrictionValues IsNot Nothing AndAlso restrictionValues.Length > 2 Then name = restrictionValues(2)
             Using cmd As New SqliteCommand("SELECT name AS TABLE_NAME, upper(type) AS TABLE_TYPE FROM sqlite_master WHERE type IN ('table', 'view') AND name NOT LIKE 'sqlite\_%' ESCAPE '\' AND (@name IS NULL OR name = @name COLLATE NOCASE) ORDER BY name", Inner)
                 cmd.Parameters.Add(New SqliteParameter("@name", name))
                 Dim dt As New DataTable(collectionName)
