@@ -168,6 +168,10 @@ Public Class arBarcodeHorseA7
         If position >= Val(Support.ReportContext.ActiveDocument.oStore.BeginA7ComboBox.Text) Then
             txtProductName.Visible = True
             txtPriceCash.Visible = True
+            Do While copiesLeft = 0 AndAlso row < list.RowCount
+                row += 1
+                copiesLeft = CInt(list.Rows(row - 1).Cells(3).Value)
+            Loop
             Me.Barcode1.Text = CStr(list.Rows(row - 1).Cells(0).Value)
             txtProductName.Text = CStr(list.Rows(row - 1).Cells(1).Value)
             txtPriceCash.Text = Format(CDbl(list.Rows(row - 1).Cells(2).Value), "0.00")
