@@ -43,6 +43,25 @@ Public Class BarcodeTests
     End Sub
 
     <Fact>
+    Public Sub ARowWithNoCopiesPrintsNoLabelAndTheNextRowPrintsItsCopies()
+        _form.listBarcode.Rows.Add("8851234567890", "Green tea", "15.5", "0")
+        _form.listBarcode.Rows.Add("8859876543210", "Rice", "189", "2")
+        _form.BeginA5ComboBox.Items.Add("1")
+        _form.BeginA5ComboBox.SelectedIndex = 0
+        Dim a4 As New arBarcodeA4()
+        Dim a5 As New arBarcodeHorseA5()
+        Dim a5Barcode = CType(GetType(arBarcodeHorseA5).GetProperty("Barcode1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(a5), DataDynamics.ActiveReports.Barcode)
+        Dim printed As New List(Of String)
+        AddHandler a4.FetchData, Sub(sender, e) printed.Add(a4.Barcode1.Text)
+        AddHandler a5.FetchData, Sub(sender, e) printed.Add(a5Barcode.Text)
+
+        a4.Run()
+        a5.Run()
+
+        Assert.Equal({"", "8859876543210", "8859876543210", "", "8859876543210", "8859876543210"}, printed.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ExportedListReadsBackWithoutCommasAndWithPricesInTwoDecimals()
         _form.listBarcode.Rows.Add("8851234567890", "Tea, green", "15.5", "2", "3.5")
 
@@ -54,6 +73,18 @@ Public Class BarcodeTests
         Assert.Equal(1, _form.listBarcode.RowCount)
         Assert.Equal("Tea green", _form.listBarcode.Rows(0).Cells(1).Value)
         Assert.Equal("3.50", _form.listBarcode.Rows(0).Cells(4).Value)
+    End Sub
+
+    <Fact>
+    Public Sub ImportReportsALineWhosePriceIsNoNumberAndReadsTheLinesAfterIt()
+        File.WriteAllLines(_path, {"8851234567890,Green tea,15.5,2,", "8859876543210,Rice,189,3,1.5"})
+
+        Using answers As New ModalAnswers()
+            CallPrivate("ImportBarcodeFile", _path)
+            Assert.Single(answers.Shown)
+        End Using
+        Assert.Equal(1, _form.listBarcode.RowCount)
+        Assert.Equal("1.50", _form.listBarcode.Rows(0).Cells(4).Value)
     End Sub
 
     <Fact>

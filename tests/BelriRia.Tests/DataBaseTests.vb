@@ -56,6 +56,17 @@ Public Class DataBaseTests
     End Sub
 
     <Fact>
+    Public Sub PKControlGivesEachNewNameTheNextKey()
+        Using answers As New ModalAnswers()
+            Assert.Equal(1, _db.PKControl("Box", "Unit", "unitname", "unitId"))
+            Assert.Equal(2, _db.PKControl("Dozen", "Unit", "unitname", "unitId"))
+            Assert.Equal(3, _db.PKControl("Pack", "Unit", "unitname", "unitId"))
+            Assert.Empty(answers.Shown)
+        End Using
+        Assert.Equal(3L, _db.RecordCount("SELECT * FROM Unit"))
+    End Sub
+
+    <Fact>
     Public Sub MainWindowFindsTheShippedInvoiceBillTableAndItsFields()
         Using main As New frmMain()
             Assert.True(main.DoesTableExist("invbill"))
