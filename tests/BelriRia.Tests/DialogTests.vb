@@ -91,6 +91,16 @@ Public Class DialogTests
         Assert.False(DatabaseModule.IsInitialized)
     End Sub
 
+    <Fact>
+    Public Sub TheDateRangeClosedByItsWindowTellsTheCallerNoRangeWasChosen()
+        Dim list As frmReceivedMain = ReceivedList()
+        DatabaseModule.IsInitialized = True
+
+        Answer(Of frmCalendar)(Sub(window) window.Close(), Sub() list.FilterDateBtn.PerformClick())
+
+        Assert.False(DatabaseModule.IsInitialized)
+    End Sub
+
     ''' <summary>
     ''' OK hands the main window back its clicks (under Mono a shown dialog that is only disposed
     ''' leaves the windows that ShowDialog disabled as they are), so the date button shows the date
