@@ -66,7 +66,7 @@ Partial Public Class arCashReceiptTax5x9
     Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.GetPageSettings(Me)
         Support.FlightHolder.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149836)))
-        Support.CreditNotes.SetValue(Support.GridHolder.GetMargins(settings), Support.ResourceReader.ReadSingle(149840))
+        Support.CreditNotes.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149840)))
         Support.CassiaHolder.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149844)))
         Support.ProtectedSelfHolder019.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149848)))
         ' PrinterMode is read once here, so a change to it during this call has no effect until
