@@ -63,7 +63,7 @@ Partial Public Class arInvBillA4
     Private Sub ConfigurePage(sender As Object, e As System.EventArgs) Handles Me.PageStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161916)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.ResourceReader.ReadSingle(161920))
+        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161920)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161924)))
         Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161928)))
         ' Orientation is set before the paper kind is chosen.
