@@ -61,11 +61,10 @@ Partial Public Class arQuotationA401
 
 	Private Sub OnReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
 		Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
-		' Four values are applied through the GridHolder result of the same settings object. The
-		' second value is passed as read, while the others first go through
-		' InstanceHolder108.Convert. Keep that difference if these values change.
+		' Four values are applied through the GridHolder result of the same settings object, each
+		' first going through InstanceHolder108.Convert.
 		Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171540)))
-		Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.ResourceReader.ReadSingle(171544))
+		Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171544)))
 		Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171548)))
 		Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171552)))
 		Support.ContextMenu.Invoke(settings, Support.ResourceReader.ReadInt32(171556))
