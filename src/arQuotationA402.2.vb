@@ -75,8 +75,7 @@ Partial Public Class arQuotationA402
         Dim c As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
         ' These margin values go through ConvertUnit before being applied.
         FlightHolder.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174824)))
-        ' This value is passed as read from the table, without ConvertUnit.
-        CreditNotes.Invoke(GridHolder.Invoke(c), ConstantTable.ReadSingle(174828))
+        CreditNotes.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174828)))
         CassiaHolder.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174832)))
         ProtectedSelfHolder019.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174836)))
         Support.ContextMenu.Invoke(c, CType(ConstantTable.GetValue(174840), DataDynamics.ActiveReports.Document.PageOrientation))
