@@ -5,6 +5,10 @@ Imports Support
 Partial Public Class arCashReceiptTaxA4
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+    Private sealImage As Image
+
 #Region "Events"
 
     ''' <summary>
@@ -45,9 +49,9 @@ Partial Public Class arCashReceiptTaxA4
                     ' CDbl, so the format must round-trip through CDbl. Only this retention mode
                     ' subtracts the municipal amount. Example: subtotal 1000, IR 20, IVA 150,
                     ' municipal 10 gives 820 here and 830 in the other branch.
-                    Me.txtNetAmount.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(Me.txtIRRetention.Text) - CDbl(Me.txtIVARetention.Text) - CDbl(Me.txtMunicipalRetention.Text), StringTable2.GetString(9062))
+                    Me.txtNetAmount.Text = Format(CDbl(Me.txtSubtotal.Text) - CDbl(Me.txtIRRetention.Text) - CDbl(Me.txtIVARetention.Text) - CDbl(Me.txtMunicipalRetention.Text), StringTable2.GetString(9062))
                 Else
-                    Me.txtNetAmount.Text = Format(CDbl(.txtSubtotal.Text) - CDbl(Me.txtIRRetention.Text) - CDbl(Me.txtIVARetention.Text), StringTable2.GetString(9062))
+                    Me.txtNetAmount.Text = Format(CDbl(Me.txtSubtotal.Text) - CDbl(Me.txtIRRetention.Text) - CDbl(Me.txtIVARetention.Text), StringTable2.GetString(9062))
                 End If
                 Me.txtTotalPaid.Text = Format(CDbl(.txtTotalPaid.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted total, not the raw form value, so they follow
@@ -75,7 +79,8 @@ Partial Public Class arCashReceiptTaxA4
                     ' The path is the stored prefix joined directly to the file name with no
                     ' separator added, so the prefix must supply one.
                     If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-                        Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                        If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                        Me.picLogo.Image = logoImage
                         Me.picLogo.Visible = ResourceReader.ReadInt32(153684) <> 0
                     Else
                         Me.picLogo.Visible = ResourceReader.ReadInt32(153688) <> 0
@@ -85,7 +90,8 @@ Partial Public Class arCashReceiptTaxA4
                 End If
                 If RecordStore.Product.ShowSeal Then
                     If File.Exists(DatabaseModule.MessageText & RecordStore.Product.SealFile) Then
-                        Me.picSeal.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SealFile)
+                        If sealImage Is Nothing Then sealImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.SealFile)
+                        Me.picSeal.Image = sealImage
                         Me.picSeal.Visible = ResourceReader.ReadInt32(153696) <> 0
                     Else
                         Me.picSeal.Visible = ResourceReader.ReadInt32(153700) <> 0
@@ -98,16 +104,22 @@ Partial Public Class arCashReceiptTaxA4
                     ' enabled.
                     If Trim(RecordStore.Product.TaxNumber) <> "" Then
                         Me.lblTaxId.Text = StringTable2.GetString(303845) & RecordStore.Product.TaxNumber & StringTable2.GetString(24774)
+                        Dim oldTaxIdFont As Font = Me.lblTaxId.Font
                         Me.lblTaxId.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153720))
+                        If oldTaxIdFont IsNot Nothing Then oldTaxIdFont.Dispose()
                     End If
                 End If
                 If RecordStore.Product.ShowPhone Then
                     Me.lblPhone.Text = StringTable2.GetString(303845) & RecordStore.Product.Phone & StringTable2.GetString(24774)
+                    Dim oldPhoneFont As Font = Me.lblPhone.Font
                     Me.lblPhone.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153724))
+                    If oldPhoneFont IsNot Nothing Then oldPhoneFont.Dispose()
                 End If
                 If RecordStore.Product.ShowPrintDate Then
                     Me.lblPrintDate.Text = Format(frmCashDetail.dtpEntryDate.Value, StringTable2.GetString(22572))
+                    Dim oldPrintDateFont As Font = Me.lblPrintDate.Font
                     Me.lblPrintDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153728))
+                    If oldPrintDateFont IsNot Nothing Then oldPrintDateFont.Dispose()
                 End If
             End With
         End If
@@ -124,7 +136,9 @@ Partial Public Class arCashReceiptTaxA4
         If frmCashDetail.cboPaymentType.SelectedIndex > ResourceReader.ReadInt32(153744) Then
             Me.lblPaymentDate.Text = Format(frmCashDetail.dtpEntryDate.Value, StringTable2.GetString(22572))
         End If
+        Dim oldPaymentDateFont As Font = Me.lblPaymentDate.Font
         Me.lblPaymentDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(153748))
+        If oldPaymentDateFont IsNot Nothing Then oldPaymentDateFont.Dispose()
         With frmCashDetail
             ' Bank and account are copied only for indexes 2 to 4. Other indexes leave them as
             ' designed.
