@@ -8,6 +8,9 @@ Imports Support
 Partial Public Class arQuotationA401
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+
 #Region "Methods"
     Private Sub FillReportFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageFooterBand.Format
         Dim iTotalisation As Integer
@@ -20,16 +23,15 @@ Partial Public Class arQuotationA401
             lblRemise.Text = StringTable2.GetString(295484) & .txtTauxRemise.Text & StringTable2.GetString(10647)
             txtRemise.Text = Format(CDbl(.txtMontantRemise.Text), StringTable2.GetString(9062))
             txtAcompte.Text = Format(CDbl(.txtAcompte.Text), StringTable2.GetString(9062))
-            ' Reads the total from the screen rather than the formatted report field, and takes
-            ' the deposit off as well. This replaces the net amount set above.
-            txtNetAPayer.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtRemise.Text) - CDbl(txtAcompte.Text), StringTable2.GetString(9062))
+            ' Takes the deposit off as well. This replaces the net amount set above.
+            txtNetAPayer.Text = Format(CDbl(txtTotalHT.Text) - CDbl(txtRemise.Text) - CDbl(txtAcompte.Text), StringTable2.GetString(9062))
             txtRetenue.Text = Format(CDbl(.txtMontantRetenue.Text), StringTable2.GetString(9062))
             ' Index 1 of the totalisation list also takes the deduction off the net amount; any
             ' other index leaves it out. This is the value that stays in txtNetAPayer.
             If .cboTotalisation.SelectedIndex = 1 Then
-                txtNetAPayer.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtRemise.Text) - CDbl(txtAcompte.Text) - CDbl(txtRetenue.Text), StringTable2.GetString(9062))
+                txtNetAPayer.Text = Format(CDbl(txtTotalHT.Text) - CDbl(txtRemise.Text) - CDbl(txtAcompte.Text) - CDbl(txtRetenue.Text), StringTable2.GetString(9062))
             Else
-                txtNetAPayer.Text = Format(CDbl(.txtTotalHT.Text) - CDbl(txtRemise.Text) - CDbl(txtAcompte.Text), StringTable2.GetString(9062))
+                txtNetAPayer.Text = Format(CDbl(txtTotalHT.Text) - CDbl(txtRemise.Text) - CDbl(txtAcompte.Text), StringTable2.GetString(9062))
             End If
             txtResteAPayer.Text = Format(CDbl(.txtResteAPayer.Text), StringTable2.GetString(9062))
             ' The amount in words comes from the screen's remaining balance, not from
@@ -48,7 +50,8 @@ Partial Public Class arQuotationA401
                 ' file is missing, no image is loaded.
                 If IO.File.Exists(DatabaseModule.MessageText & RecordStore.Defaults.FichierLogo) Then
                     ' Image.FromFile keeps the file locked while the image is held.
-                    picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.FichierLogo)
+                    If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Defaults.FichierLogo)
+                    picLogo.Image = logoImage
                     picLogo.Visible = ResourceReader.ReadInt32(171628) <> 0
                 Else
                     picLogo.Visible = ResourceReader.ReadInt32(171632) <> 0
@@ -60,13 +63,17 @@ Partial Public Class arQuotationA401
             If RecordStore.Defaults.AfficherTampon Then
                 If If(StrComp(Trim(RecordStore.Defaults.TexteTampon), "", If(ResourceReader.ReadInt32(171640) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(171644), 1, 0) = ResourceReader.ReadInt32(171648) Then
                     lblTampon.Text = StringTable2.GetString(303845) & RecordStore.Defaults.TexteTampon & StringTable2.GetString(24774)
+                    Dim oldTamponFont As Font = lblTampon.Font
                     lblTampon.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(171652))
+                    If oldTamponFont IsNot Nothing Then oldTamponFont.Dispose()
                 End If
             End If
 
             If RecordStore.Defaults.AfficherDate Then
                 lblDate.Text = Format(.dtpDate.Value, StringTable2.GetString(22572))
+                Dim oldDateFont As Font = lblDate.Font
                 lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(171656))
+                If oldDateFont IsNot Nothing Then oldDateFont.Dispose()
             End If
 
             If If(.chkBanque.Checked, 1, 0) = ResourceReader.ReadInt32(171660) Then
