@@ -4,6 +4,9 @@ Imports Support
 Partial Public Class arQuotationA402
     Inherits DataDynamics.ActiveReports.ActiveReport
 
+    ' Each image file is read once per report run and shown on every page.
+    Private logoImage As Image
+
     ''' <summary>
     ''' Fills the report from the quotation screen that is open. Every amount goes through CDbl, so
     ''' an empty or non-numeric field on the form throws and the report is left unfilled.
@@ -15,17 +18,17 @@ Partial Public Class arQuotationA402
         Me.txtHTNetAccount.Text = Format(CDbl(Me.txtTotHT.Text) - CDbl(Me.txtRemise.Text), StringTable2.GetString(9062))
         Me.txtRemise.Text = Format(CDbl(fDoc.txtDiscountAmount.Text), StringTable2.GetString(9062))
         Me.txtAccount.Text = Format(CDbl(fDoc.txtAccount.Text), StringTable2.GetString(9062))
-        ' The net reads back the discount and deposit as already formatted, so any rounding from
-        ' the format carries into it. Example: 1000 − 100 − 200 = 700.
-        Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text), StringTable2.GetString(9062))
+        ' The net reads back the total, discount and deposit as already formatted, so any
+        ' rounding from the format carries into it. Example: 1000 − 100 − 200 = 700.
+        Me.txtHTNetAccount.Text = Format(CDbl(Me.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text), StringTable2.GetString(9062))
         Me.txtAvoirpur.Text = Format(CDbl(fDoc.txtUsedValue.Text), StringTable2.GetString(9062))
         Dim docType As Integer
         ' For this one document type, the used value is also taken off. Example: 1000 − 100 − 200
         ' − 50 = 650.
         If fDoc.cboDocType.SelectedIndex = ResourceReader.ReadInt32(174904) Then
-            Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text) - CDbl(Me.txtAvoirpur.Text), StringTable2.GetString(9062))
+            Me.txtHTNetAccount.Text = Format(CDbl(Me.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text) - CDbl(Me.txtAvoirpur.Text), StringTable2.GetString(9062))
         Else
-            Me.txtHTNetAccount.Text = Format(CDbl(fDoc.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text), StringTable2.GetString(9062))
+            Me.txtHTNetAccount.Text = Format(CDbl(Me.txtTotHT.Text) - CDbl(Me.txtRemise.Text) - CDbl(Me.txtAccount.Text), StringTable2.GetString(9062))
         End If
         Me.txtTotTTC.Text = Format(CDbl(fDoc.txtTotTTC.Text), StringTable2.GetString(9062))
         ' Words are built from the formatted total, so they match the printed figure.
@@ -39,7 +42,8 @@ Partial Public Class arQuotationA402
             ' Folder and file name are joined with no separator added. The image is loaded only
             ' when that file exists.
             If File.Exists(DatabaseModule.MessageText & RecordStore.Product.LogoFile) Then
-                Me.picLogo.Image = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
+                Me.picLogo.Image = logoImage
                 Me.picLogo.Visible = ResourceReader.ReadInt32(174908) <> 0
             Else
                 Me.picLogo.Visible = ResourceReader.ReadInt32(174912) <> 0
@@ -50,12 +54,16 @@ Partial Public Class arQuotationA402
         If RecordStore.Product.ShowSlogan Then
             If If(StrComp(RecordStore.Product.Slogan.Trim(), "", If(ResourceReader.ReadInt32(174920) <> 0, CompareMethod.Text, CompareMethod.Binary)) = ResourceReader.ReadInt32(174924), 1, 0) = ResourceReader.ReadInt32(174928) Then
                 Me.lblSlogan.Text = StringTable2.GetString(303845) & RecordStore.Product.Slogan & StringTable2.GetString(24774)
+                Dim oldSloganFont As Font = Me.lblSlogan.Font
                 Me.lblSlogan.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(174932))
+                If oldSloganFont IsNot Nothing Then oldSloganFont.Dispose()
             End If
         End If
         If RecordStore.Product.ShowDate Then
             Me.lblDate.Text = Format(fDoc.dtpDate.Value, StringTable2.GetString(22572))
+            Dim oldDateFont As Font = Me.lblDate.Font
             Me.lblDate.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(174936))
+            If oldDateFont IsNot Nothing Then oldDateFont.Dispose()
         End If
         ' Visibility changes only when the checkbox matches the stored value. Otherwise the
         ' designer's settings stay in place.
