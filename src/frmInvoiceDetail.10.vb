@@ -32,6 +32,7 @@ Partial Public Class frmInvoiceDetail
         Holder49.Invoke(cmdSelect, DatabaseModule.Connection)
         StatusBarHolder.Invoke(cmdSelect, DatabaseModule.SqlText)
         DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmdSelect)
+        Try
         ' Taken before any row is added. The new line is then addressed at this index, so it must
         ' stay the count from before the add.
         lngRowCount = KestrelHolder.GetLimit(_dataGridView)
@@ -99,6 +100,11 @@ Partial Public Class frmInvoiceDetail
                 blnResult = ResourceReader.ReadInt32(67952) <> 0
             End If
         End If
+        Catch
+            ReaderCloser.Invoke(DatabaseModule.Reader)
+            SlotHolder062.Invoke(cmdSelect)
+            Throw
+        End Try
         ' Common exit for the matched, new-line and no-record paths. The reader is handled before
         ' the command it came from.
         ReaderCloser.Invoke(DatabaseModule.Reader)
