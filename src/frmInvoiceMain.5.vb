@@ -32,6 +32,7 @@ Partial Public Class frmInvoiceMain
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         recordCount = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -47,8 +48,10 @@ Partial Public Class frmInvoiceMain
             End If
             recordCount += 1
         End While
+        Finally
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         txtSearch.Text = ""
         Dim focused As Boolean = txtSearch.Focus()
