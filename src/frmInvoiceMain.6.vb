@@ -36,6 +36,7 @@ Partial Class frmInvoiceMain
             End If
             DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
             DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+            Try
             recordCount = ResourceReader.ReadInt32(76292)
             While DatabaseModule.Reader.Read()
                 If DatabaseModule.Reader.HasRows Then
@@ -49,8 +50,10 @@ Partial Class frmInvoiceMain
             ' The unit label sits right of the count label, so it must be placed after the count
             ' text is set.
             lblRecordUnit.Left = lblRecordCount.Left + lblRecordCount.Width + ResourceReader.ReadInt32(76340)
+            Finally
             DatabaseModule.Reader.Close()
             DatabaseModule.Command.Dispose()
+            End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message, StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(76344), MessageBoxButtons), CType(ResourceReader.ReadInt32(76348), MessageBoxIcon))
         End Try
