@@ -85,6 +85,7 @@ Partial Public Class frmInvoiceMain
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(78504) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         copyCount = ResourceReader.ReadInt32(78508)
 
         While DatabaseModule.Reader.Read
@@ -97,9 +98,11 @@ Partial Public Class frmInvoiceMain
             ' returned.
             copyCount = copyCount + ResourceReader.ReadInt32(78552)
         End While
+        Finally
         ' The reader must be closed before the shared connection can run another command.
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         txtCopiesFilter.Text = ""
         txtCopiesFilter.Focus()
