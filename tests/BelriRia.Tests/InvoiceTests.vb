@@ -251,6 +251,15 @@ Public Class InvoiceTests
         Assert.False(_invoice.chkTarget.Checked)
     End Sub
 
+    <Fact>
+    Public Sub PrintWithNoInvoiceNumberShowsAnErrorAndAsksNothing()
+        _invoice._invoiceIdTextBox.Text = ""
+
+        _invoice._previewButton.PerformClick()
+
+        Assert.Equal({"Error"}, _messages.Shown)
+    End Sub
+
     Private Shared Sub KeyPress(ByVal box As Control, ByVal e As KeyPressEventArgs)
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {e})
     End Sub

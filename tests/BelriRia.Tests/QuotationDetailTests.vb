@@ -58,4 +58,18 @@ Public Class QuotationDetailTests
 
         Assert.NotEmpty(quotation.txtQty.Text)
     End Sub
+
+    <Theory>
+    <InlineData("txtLength")>
+    <InlineData("txtWidth")>
+    Public Sub EnterInAnEmptyLengthOrWidthBoxIsTakenWithoutAnError(box As String)
+        Dim quotation As frmQuotationDetail = NewQuotation()
+        Dim field As Control = quotation.Controls.Find(box, True).Single()
+        field.Text = ""
+        Dim enter As New KeyPressEventArgs(ChrW(13))
+
+        WindowActions.Raise(field, "OnKeyPress", enter)
+
+        Assert.True(enter.Handled)
+    End Sub
 End Class
