@@ -53,7 +53,8 @@ Partial Public Class frmCustomer
                     End If
                     ' This opens the file with whatever program Windows associates with its
                     ' extension.
-                    Dim App As Process = Process.Start(dlgSave.FileName)
+                    Using App As Process = Process.Start(dlgSave.FileName)
+                    End Using
                 End If
             Catch ex As Exception
                 ' Any failure while exporting or opening the file ends up here, so the search
@@ -87,7 +88,8 @@ Partial Public Class frmCustomer
                                 ' The document must be built before it can be exported.
                                 CpLink.CreateDocument()
                                 CpLink.PrintingSystem.ExportToPdf(dlgSave.FileName)
-                                Dim App As Process = Process.Start(dlgSave.FileName)
+                                Using App As Process = Process.Start(dlgSave.FileName)
+                                End Using
                             End Using
                         End Using
                     End If

@@ -41,7 +41,8 @@ Partial Public Class frmEmployee
                     End If
                     ' This opens the file in whatever program Windows associates with its
                     ' extension.
-                    Dim proc As System.Diagnostics.Process = System.Diagnostics.Process.Start(_sFileName.FileName) ' Open the file after exported
+                    Using proc As System.Diagnostics.Process = System.Diagnostics.Process.Start(_sFileName.FileName) ' Open the file after exported
+                    End Using
                 End If
 
             Catch ex As Exception
@@ -82,7 +83,8 @@ Partial Public Class frmEmployee
                     ' The document must be built before ExportToPdf, or there is nothing to write.
                     printableComponentLink1.CreateDocument()
                     printableComponentLink1.PrintingSystem.ExportToPdf(_sFileName.FileName) 'export to pdf
-                    Dim proc As System.Diagnostics.Process = System.Diagnostics.Process.Start(_sFileName.FileName)  ' Open the file after exported
+                    Using proc As System.Diagnostics.Process = System.Diagnostics.Process.Start(_sFileName.FileName)  ' Open the file after exported
+                    End Using
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, gProjName, MessageBoxButtons.OK, MessageBoxIcon.Error)

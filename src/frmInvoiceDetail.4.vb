@@ -130,7 +130,8 @@ Partial Public Class frmInvoiceDetail
                 ' A cancelled dialog exports nothing; export and viewer-launch failures both land
                 ' in the same Catch.
                 pdfToExport.Export(_viewerOne.Document, sf.FileName)
-                Process.Start(sf.FileName)
+                Using Process.Start(sf.FileName)
+                End Using
             End If
         Catch ex As Exception
             Dim errorResult As DialogResult = MessageBox.Show(ex.Message, StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(64512), MessageBoxButtons), CType(ConstantTable.ReadInt32(64516), MessageBoxIcon))

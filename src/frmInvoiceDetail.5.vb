@@ -37,7 +37,8 @@ Partial Public Class frmInvoiceDetail
 
                     ' Runs only after the export returns, so a failed export never opens a file.
                     ' Windows picks the program by the file's extension.
-                    Process.Start(dlgSave.FileName)
+                    Using Process.Start(dlgSave.FileName)
+                    End Using
 
                 End If
  

@@ -90,7 +90,8 @@ Partial Public Class frmInvoiceMain
 
                     ' The file is opened only after the export call returns, so the file is
                     ' complete before it is opened. The returned process is not waited on.
-                    Dim Processrun As System.Diagnostics.Process = InstanceHolder146.Execute(AuditHolder.Invoke(SaveFD))
+                    Using Processrun As System.Diagnostics.Process = InstanceHolder146.Execute(AuditHolder.Invoke(SaveFD))
+                    End Using
                 End If
 
             Catch ex As Exception
@@ -134,7 +135,8 @@ Partial Public Class frmInvoiceMain
                 SlotHolder121.Invoke(Rpt)
                 ProtectedSelfHolder071.Invoke(Holder1252.Invoke(Rpt), AuditHolder.Invoke(SaveFD))
 
-                Dim Processrun As System.Diagnostics.Process = InstanceHolder146.Execute(AuditHolder.Invoke(SaveFD))
+                Using Processrun As System.Diagnostics.Process = InstanceHolder146.Execute(AuditHolder.Invoke(SaveFD))
+                End Using
                 Finally
                     Rpt.Dispose()
                     PrintSys.Dispose()

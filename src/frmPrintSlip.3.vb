@@ -66,7 +66,8 @@ Partial Public Class frmPrintSlip
                 pdfExport.Export(AxViewer1.Document, saveFileDialog.FileName)
                 ' Opens the file with the program Windows associates with PDF, only after the
                 ' export has written it.
-                System.Diagnostics.Process.Start(saveFileDialog.FileName)
+                Using System.Diagnostics.Process.Start(saveFileDialog.FileName)
+                End Using
             End If
         End If
     End Sub

@@ -79,7 +79,8 @@ Partial Public Class frmProduct
                 printTool.PrintingSystem.ExportToPdf(SaveFileDialog1.FileName)
 
                 ' Opens the exported file in the program associated with its extension.
-                Dim pro As System.Diagnostics.Process = Process.Start(SaveFileDialog1.FileName)
+                Using pro As System.Diagnostics.Process = Process.Start(SaveFileDialog1.FileName)
+                End Using
             End If
             Finally
                 bbtnCategory.Enabled = True
@@ -134,7 +135,8 @@ Partial Public Class frmProduct
                         GrdTransaction.ExportToXlsx(SaveFileDialog1.FileName, xlsxOptions)
                     End If
 
-                    Dim pro As System.Diagnostics.Process = Process.Start(SaveFileDialog1.FileName)
+                    Using pro As System.Diagnostics.Process = Process.Start(SaveFileDialog1.FileName)
+                    End Using
                 End If
             Catch ex As Exception
                 Dim result = MessageBox.Show(ex.Message, CommonExceptionCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -64,7 +64,8 @@ Partial Public Class frmQuotationDetail
             opdf.Export(secQuotationDetail.Document, foldernm)
             ' This opens the saved file in its associated program. If that fails, the file has
             ' already been written and the error goes to the message box below.
-            Dim p As Process = System.Diagnostics.Process.Start(foldernm)
+            Using p As Process = System.Diagnostics.Process.Start(foldernm)
+            End Using
         Catch excp As Exception
             ' Export and launch errors are shown to the user and not rethrown.
             MessageBox.Show(excp.Message, StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -95,7 +96,8 @@ Partial Public Class frmQuotationDetail
             oXlsExport = New XlsExport
             oXls = New XlsExport
             oXls.Export(secQuotationDetail.Document, foldernm)
-            Dim p As Process = System.Diagnostics.Process.Start(foldernm)
+            Using p As Process = System.Diagnostics.Process.Start(foldernm)
+            End Using
         Catch excp As Exception
             MessageBox.Show(excp.Message, StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -91,7 +91,8 @@ Partial Public Class frmQuotationMain
                 End If
                 ' Opens the file with its associated application; a failure here is shown by
                 ' the Catch below.
-                Process.Start(saveDialog.FileName)
+                Using Process.Start(saveDialog.FileName)
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, Support.StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(107032), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(107036), MessageBoxIcon))
@@ -132,7 +133,8 @@ Partial Public Class frmQuotationMain
             ' here.
             printLink.CreateDocument()
             printLink.PrintingSystem.ExportToPdf(saveDialog.FileName)
-            Process.Start(saveDialog.FileName)
+            Using Process.Start(saveDialog.FileName)
+            End Using
             Finally
                 printLink.Dispose()
                 printSystem.Dispose()

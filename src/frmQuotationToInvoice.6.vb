@@ -31,7 +31,8 @@ Partial Public Class frmQuotationToInvoice
                     Call gridMaterielInfo.ExportToXlsx(objdlgsave.FileName)
                 End If
                 ' Opens the saved file in the program Windows associates with its extension.
-                System.Diagnostics.Process.Start(objdlgsave.FileName)
+                Using System.Diagnostics.Process.Start(objdlgsave.FileName)
+                End Using
             End If
         End If
     End Sub

@@ -90,7 +90,8 @@ Partial Public Class frmReceivedMain
                         ReceiptHolder2.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
                     End If
                     ' Opens the file just written, using the path taken from the dialog.
-                    Dim openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
+                    Using openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
+                    End Using
                 End If
             Catch ex As Exception
                 ' Failures from the dialog, the export or the opening step all end up here and are
@@ -129,7 +130,8 @@ Partial Public Class frmReceivedMain
                 ProtectedSelfHolder071.Invoke(Holder1252.Invoke(printLink), AuditHolder.Invoke(saveDialog))
                 printLink.Dispose()
                 printSystem.Dispose()
-                Dim openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
+                Using openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
+                End Using
             End If
             Catch ex As Exception
                 Dim errorResult As DialogResult = SelfHolder112.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))

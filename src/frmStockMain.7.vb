@@ -88,7 +88,8 @@ Partial Public Class frmStockMain
                 DxGrid1.ExportToXlsx(saveDlg.FileName)
             End If
             ' Opens the saved file with whatever program the system associates with its extension.
-            Process.Start(saveDlg.FileName)
+            Using Process.Start(saveDlg.FileName)
+            End Using
         End If
         BtnExportToExcel.Enabled = CBool(ResourceReader.ReadInt32(136976))
     End Sub

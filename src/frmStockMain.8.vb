@@ -41,7 +41,8 @@ Partial Public Class frmStockMain
             _Link.CreateDocument()
             _Link.PrintingSystem.ExportToXls(saveGridTemplate.FileName)
             ' Opens the saved file in the program registered for .xls.
-            Diagnostics.Process.Start(saveGridTemplate.FileName)
+            Using Diagnostics.Process.Start(saveGridTemplate.FileName)
+            End Using
         End If
 
         btnExport.Enabled = True
