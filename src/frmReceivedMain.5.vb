@@ -64,10 +64,11 @@ Partial Public Class frmReceivedMain
             ' Keeps lblRecords 6 pixels to the right of lblCount, whose width changes with the new
             ' text.
             lblRecords.Left = lblCount.Left + lblCount.Width + 6
-            Reader.Close()
-            Command.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
+            If Command IsNot Nothing Then Command.Dispose()
         End Try
 
         ' This reset runs even when the load failed.
