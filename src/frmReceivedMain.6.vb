@@ -243,6 +243,10 @@ Partial Public Class frmReceivedMain
                 IsSaved = False
                 AppFlags.IsEditMode = False
             Catch ex As Exception
+                IsDataLoaded = False
+                IsSaved = False
+                AppFlags.IsEditMode = False
+                MyPresentException(ex, _Error)
             End Try
         End If
     End Sub
