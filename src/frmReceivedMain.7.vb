@@ -8,6 +8,8 @@ Partial Public Class frmReceivedMain
     Inherits Form
 
 #Region "GridAndXtra Editors Events"
+    Private isF5KeyDown As Boolean
+
     Private Sub ReceivedKeyPress(sender As Object, e As KeyPressEventArgs) Handles GridView.KeyPress
         Try
             ' Reads the focused row first. If no row is focused, the lookup fails and the Catch
@@ -17,7 +19,7 @@ Partial Public Class frmReceivedMain
             ' neither do the Up and Down codes.
             If (dgvReceived.FocusedColumn.FieldName = "ReceivedNo" AndAlso e.KeyChar <> ControlChars.Cr AndAlso e.KeyChar <> " "c AndAlso e.KeyChar <> vbTab) OrElse e.KeyChar = Chr(Keys.Down) OrElse e.KeyChar = Chr(Keys.Up) Then
             Else
-                If e.KeyChar = Chr(Keys.F5) Then
+                If isF5KeyDown AndAlso e.KeyChar = Chr(Keys.F5) Then
                     ' The third argument is always True inside this branch.
                     enable_disable_grid_columns(dgvReceived, Not (dgvReceived.Columns("CostPrice").OptionsColumn.ShowInCustomizationForm), e.KeyChar = Chr(Keys.F5))
 
@@ -42,6 +44,14 @@ Partial Public Class frmReceivedMain
     Private Sub HandleKeyDown3(ByVal sender As Object, ByVal e As KeyEventArgs) Handles GridView.KeyDown
         If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then
             dgvReceived_click()
+            e.Handled = True
+        ElseIf e.KeyCode = Keys.F5 Then
+            isF5KeyDown = True
+            Try
+                ReceivedKeyPress(sender, New KeyPressEventArgs(Chr(Keys.F5)))
+            Finally
+                isF5KeyDown = False
+            End Try
             e.Handled = True
         End If
     End Sub
