@@ -46,6 +46,7 @@ Partial Public Class frmReceivedMain
                 Holder49.Invoke(cmd, DatabaseModule.Connection)
                 StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
                 DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+                Try
                 While InstanceHolder109.Invoke(DatabaseModule.Reader)
                     ' Each row read gives one statement built from five parts, the last one empty.
                     SqlParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(123592))
@@ -57,8 +58,10 @@ Partial Public Class frmReceivedMain
                     DatabaseModule.SqlText = SharedHolder031.Execute(SqlParts)
                     ZincHolder.Invoke(_database, DatabaseModule.SqlText)
                 End While
+                Finally
                 ' The reader is closed before the statements that follow.
                 ReaderCloser.Invoke(DatabaseModule.Reader)
+                End Try
                 StrSQL = DayHolder.Execute(StringTable2.GetString(249615), SlotHolder009.Execute(RecID))
                 ' The second statement runs only if the first one reports success.
                 If ZincHolder.Invoke(_database, StrSQL) Then
@@ -73,6 +76,7 @@ Partial Public Class frmReceivedMain
                 AddressHolder.Invoke(lblCountTail, CompanyHolder.Invoke(lblCount) + InstanceHolder021.Invoke(lblCount) + ResourceReader.ReadInt32(123616))
             End If
         Catch ex As Exception
+            SelfHolder112.Execute(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
         End Try
     End Sub
 
