@@ -18,7 +18,6 @@ Partial Public Class frmSearchCustomer
             Case Keys.Enter
                 ' Marking Enter handled keeps the grid from acting on the key itself.
                 e.Handled = True
-            Case Keys.Return
                 If ItemSelect.Visible And ItemSelect.Enabled Then
                     HandleGroupChange(sender, e)
                 End If
