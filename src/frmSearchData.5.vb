@@ -26,7 +26,7 @@ Partial Public Class frmSearchData
     Private Sub HandleGridCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellClick
         ' If the grid has no more rows than this threshold, nothing is returned and the window
         ' stays open.
-        If DTG_VIEW.Rows.Count > ResourceReader.ReadInt32(130392) Then
+        If e.RowIndex >= 0 AndAlso DTG_VIEW.Rows.Count > ResourceReader.ReadInt32(130392) Then
             ' Under Option Compare Text, these caption matches ignore case.
             Select Case DatabaseModule.Caption
                 Case StringTable2.GetString(198675)
