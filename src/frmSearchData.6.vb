@@ -30,9 +30,10 @@ Partial Public Class frmSearchData
 
     Private Sub HandleSearchKeyDown(sender As Object, e As KeyEventArgs) Handles dgvData.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' Enter acts like clicking the current cell, so the grid must have a current cell
-            ' here.
-            HandleGridCellClick(grdView, New DataGridViewCellEventArgs(grdView.CurrentCell.ColumnIndex, grdView.CurrentCell.RowIndex))
+            ' Enter acts like clicking the current cell, when the grid has a current cell.
+            If grdView.CurrentCell IsNot Nothing Then
+                HandleGridCellClick(grdView, New DataGridViewCellEventArgs(grdView.CurrentCell.ColumnIndex, grdView.CurrentCell.RowIndex))
+            End If
             ' Suppressing the key stops the control from also handling Enter.
             e.SuppressKeyPress = True
         End If
