@@ -69,8 +69,8 @@ Public Class frmSetMargin
         Select Case e.KeyCode
             Case Keys.Enter
                 e.SuppressKeyPress = True
-                ' Enter is suppressed and turned into Tab so focus moves on, which fires the next
-                ' box's Enter handler.
+                ' Enter is suppressed and turned into Tab so focus moves on, which stores this box's
+                ' value and fires the next box's Enter handler.
                 SendKeys.Send("{TAB}")
             Case Else
                 e.Handled = True
@@ -78,10 +78,10 @@ Public Class frmSetMargin
     End Sub
 
     ''' <summary>
-    ''' Runs when the box gains focus, so it stores the value the box holds at that moment, not a
-    ''' later edit.
+    ''' Runs when the box gains or loses focus, so an edit is stored when focus moves away from
+    ''' the box.
     ''' </summary>
-    Private Sub Top5Layer1Input_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Top5Layer1Input.Enter
+    Private Sub Top5Layer1Input_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Top5Layer1Input.Enter, Top5Layer1Input.Leave
         If CDbl(Top5Layer1Input.Value) >= 0 Then
             AppFlags.Top5Layer1 = CDbl(Top5Layer1Input.Value)
         Else
@@ -100,10 +100,9 @@ Public Class frmSetMargin
                     ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
                     ARZ.ReceiptViewer.Document = oARZ.Document
             End Select
-            ' Here the value is saved only inside the row check. CStr uses the current culture's
-            ' decimal separator.
-            SettingsStore.Write("Margin", "Top5Layer1", CStr(AppFlags.Top5Layer1))
         End If
+        ' CStr uses the current culture's decimal separator.
+        SettingsStore.Write("Margin", "Top5Layer1", CStr(AppFlags.Top5Layer1))
         ARZ = Nothing
     End Sub
 
@@ -117,9 +116,9 @@ Public Class frmSetMargin
         End Select
     End Sub
 
-    Private Sub Top5Layer2Input_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Top5Layer2Input.Enter
+    Private Sub Top5Layer2Input_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Top5Layer2Input.Enter, Top5Layer2Input.Leave
         AppFlags.Top5Layer2 = CDbl(Top5Layer2Input.Value)
-        ' This value is saved on every entry, whatever the invoice grid holds.
+        ' This value is saved on every entry and exit, whatever the invoice grid holds.
         SettingsStore.Write("Margin", "Top5Layer2", CStr(AppFlags.Top5Layer2))
         Dim ARZ As frmInvoiceDetail = My.Forms.frmInvoiceDetail
         If ARZ.GridViewDetail.RowCount > 1 Then
@@ -144,7 +143,7 @@ Public Class frmSetMargin
         End Select
     End Sub
 
-    Private Sub Top6Layer1Input_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Top6Layer1Input.Enter
+    Private Sub Top6Layer1Input_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Top6Layer1Input.Enter, Top6Layer1Input.Leave
         If CDbl(Top6Layer1Input.Value) >= 0 Then
             AppFlags.Top6Layer1 = CDbl(Top6Layer1Input.Value)
         Else
@@ -160,8 +159,8 @@ Public Class frmSetMargin
                     ARZ.ReceiptViewer.ReportViewer.Zoom = 1.0F
                     ARZ.ReceiptViewer.Document = oARZ.Document
             End Select
-            SettingsStore.Write("Margin", "Top6Layer1", CStr(AppFlags.Top6Layer1))
         End If
+        SettingsStore.Write("Margin", "Top6Layer1", CStr(AppFlags.Top6Layer1))
         ARZ = Nothing
     End Sub
 
@@ -175,7 +174,7 @@ Public Class frmSetMargin
         End Select
     End Sub
 
-    Private Sub Top6Layer2Input_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Top6Layer2Input.Enter
+    Private Sub Top6Layer2Input_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Top6Layer2Input.Enter, Top6Layer2Input.Leave
         If CDbl(Top6Layer2Input.Value) >= 0 Then
             AppFlags.Top6Layer2 = CDbl(Top6Layer2Input.Value)
         Else
