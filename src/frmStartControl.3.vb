@@ -9,7 +9,7 @@ Partial Public Class frmStartControl
         ' method sets them again before use. If two of these methods overlapped, one could replace
         ' the other's query.
         DatabaseModule.SqlText = StringTable2.GetString(263901)
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
         Dim total As Double
         Dim isMatch As Boolean
         Try
@@ -37,6 +37,10 @@ Partial Public Class frmStartControl
             ' leaves the previous figure showing.
             ModuleHolder.Invoke(lblDailySales, InstanceHolder095.Run(StringTable2.GetString(264396), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                ReaderCloser.Invoke(reader)
+                SlotHolder062.Invoke(DatabaseModule.Command)
+            End If
             ' Only an exception whose text check scores above the stored limit leads to the
             ' message and the helper start. Every other exception is dropped here, and the label
             ' keeps whatever it showed before.
@@ -58,7 +62,7 @@ Partial Public Class frmStartControl
     ''' </summary>
     Private Sub ExportWeeklySales()
         DatabaseModule.SqlText = StringTable2.GetString(264882)
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
         Dim total As Double
         Dim isMatch As Boolean
         Try
@@ -78,6 +82,10 @@ Partial Public Class frmStartControl
             SlotHolder062.Invoke(DatabaseModule.Command)
             ModuleHolder.Invoke(lblWeeklySales, InstanceHolder095.Run(StringTable2.GetString(265352), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                ReaderCloser.Invoke(reader)
+                SlotHolder062.Invoke(DatabaseModule.Command)
+            End If
             isMatch = SlotHolder010.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134348), CompareMethod)) > ResourceReader.ReadInt32(134352)
             If isMatch Then
                 Dim result As DialogResult = SelfHolder112.Run(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
@@ -94,7 +102,7 @@ Partial Public Class frmStartControl
     ''' </summary>
     Private Sub ExportMonthlySales()
         DatabaseModule.SqlText = StringTable2.GetString(265435)
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
         Dim total As Double
         Dim isMatch As Boolean
         Try
@@ -114,6 +122,10 @@ Partial Public Class frmStartControl
             SlotHolder062.Invoke(DatabaseModule.Command)
             ModuleHolder.Invoke(lblMonthlySales, InstanceHolder095.Run(StringTable2.GetString(265929), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                ReaderCloser.Invoke(reader)
+                SlotHolder062.Invoke(DatabaseModule.Command)
+            End If
             isMatch = SlotHolder010.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134380), CompareMethod)) > ResourceReader.ReadInt32(134384)
             If isMatch Then
                 Dim result As DialogResult = SelfHolder112.Run(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
