@@ -51,22 +51,25 @@ Partial Public Class frmStockMain
         If CInt(DatabaseModule.Connection.State) = ResourceReader.ReadInt32(135928) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
-        RecordCount = ResourceReader.ReadInt32(135932)
-        Do While DatabaseModule.Reader.Read()
-            If DatabaseModule.Reader.HasRows Then
-                Dim NewRow As DataRow = _stockTable.Rows.Add(New Object() {
-                    DatabaseModule.Reader(StringTable2.GetString(241398)).ToString(),
-                    DatabaseModule.Reader(StringTable2.GetString(27341)).ToString(),
-                    DatabaseModule.Reader(StringTable2.GetString(235954)).ToString(),
-                    DatabaseModule.Reader(StringTable2.GetString(235996)).ToString(),
-                    DatabaseModule.Reader(StringTable2.GetString(134567)).ToString()})
-            End If
-            RecordCount = RecordCount + ResourceReader.ReadInt32(135960)
-        Loop
-        ' The reader is closed before the command is disposed. An OleDb connection cannot run
-        ' another command while a reader is still open on it.
-        DatabaseModule.Reader.Close()
-        DatabaseModule.Command.Dispose()
+        Try
+            RecordCount = ResourceReader.ReadInt32(135932)
+            Do While DatabaseModule.Reader.Read()
+                If DatabaseModule.Reader.HasRows Then
+                    Dim NewRow As DataRow = _stockTable.Rows.Add(New Object() {
+                        DatabaseModule.Reader(StringTable2.GetString(241398)),
+                        DatabaseModule.Reader(StringTable2.GetString(27341)),
+                        DatabaseModule.Reader(StringTable2.GetString(235954)).ToString(),
+                        DatabaseModule.Reader(StringTable2.GetString(235996)),
+                        DatabaseModule.Reader(StringTable2.GetString(134567))})
+                End If
+                RecordCount = RecordCount + ResourceReader.ReadInt32(135960)
+            Loop
+        Finally
+            ' The reader is closed before the command is disposed. An OleDb connection cannot run
+            ' another command while a reader is still open on it.
+            DatabaseModule.Reader.Close()
+            DatabaseModule.Command.Dispose()
+        End Try
         ' The search box is cleared only after the query has used its text. Moving this above the
         ' query would make the filtered search use empty text.
         txtSearch.Text = ""
