@@ -35,6 +35,7 @@ Partial Public Class frmStockMain
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(136880) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         count = ResourceReader.ReadInt32(136884)
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -44,10 +45,12 @@ Partial Public Class frmStockMain
             ' loaded.
             count = count + ResourceReader.ReadInt32(136932)
         End While
+        Finally
         ' The reader is closed before the command is disposed. The shared connection is left open
         ' for the next call.
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
         txtSearch.Text = ""
         txtSearch.Focus()
         lblStatus.Text = StringTable2.GetString(29531) & count & StringTable2.GetString(29550)
@@ -67,6 +70,7 @@ Partial Public Class frmStockMain
         If GridView1.RowCount = ResourceReader.ReadInt32(136944) Then Exit Sub
         saveDlg = New SaveFileDialog()
         BtnExportToExcel.Enabled = CBool(ResourceReader.ReadInt32(136948))
+        Try
         With saveDlg
             ' The file types offered depend on the grid's row count.
             If GridView1.RowCount < ResourceReader.ReadInt32(136952) Then
@@ -91,6 +95,8 @@ Partial Public Class frmStockMain
             Using Process.Start(saveDlg.FileName)
             End Using
         End If
-        BtnExportToExcel.Enabled = CBool(ResourceReader.ReadInt32(136976))
+        Finally
+            BtnExportToExcel.Enabled = CBool(ResourceReader.ReadInt32(136976))
+        End Try
     End Sub
 End Class
