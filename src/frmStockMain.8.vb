@@ -22,6 +22,7 @@ Partial Public Class frmStockMain
 
         btnExport.Enabled = False
 
+        Try
         saveGridTemplate = New SaveFileDialog
         saveGridTemplate.Filter = "Excel Files (*.xls)|*.xls"
         saveGridTemplate.Title = "Données exportées"
@@ -45,7 +46,11 @@ Partial Public Class frmStockMain
             End Using
         End If
 
-        btnExport.Enabled = True
+        Finally
+            If _Link IsNot Nothing Then _Link.Dispose()
+            If _PrintingSystem IsNot Nothing Then _PrintingSystem.Dispose()
+            btnExport.Enabled = True
+        End Try
 
     End Sub
 
