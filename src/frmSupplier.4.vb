@@ -74,6 +74,7 @@ Partial Public Class frmSupplier
             Me.Text = cDeleteUnderline(RS(31))
             myDoSql.DumpData()
         Catch ex2 As Exception
+            MessageBox.Show(ex2.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

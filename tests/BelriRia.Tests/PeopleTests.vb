@@ -278,7 +278,9 @@ Public Class PeopleTests
 
         Using answers As New ModalAnswers(False)
             WindowActions.Click(window.MetroToolbar1, window.itemDisplay)
-            Assert.Single(answers.Shown)
+            ' The question, then the message of the error that stops the column setup (the load's
+            ' columns carry hidden field names).
+            Assert.Equal(2, answers.Shown.Count)
         End Using
 
         Assert.Equal(2, window.GridView1.RowCount)
