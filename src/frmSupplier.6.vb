@@ -60,18 +60,11 @@ Partial Public Class frmSupplier
         Dim myNewRows As DataRow
         myNewRows = myDataTable.NewRow
 
-        ' Each field is set by its Mapping name, so every Mapping here must be a column in the
-        ' returned table.
-        myNewRows(SupplierTableColumnStruct(SupIDCol).Mapping) = SupplierTableColumnStruct(SupIDCol).Default
-        myNewRows(SupplierTableColumnStruct(SupNameCol).Mapping) = SupplierTableColumnStruct(SupNameCol).Default
-        myNewRows(SupplierTableColumnStruct(SupAddressCol).Mapping) = SupplierTableColumnStruct(SupAddressCol).Default
-        myNewRows(SupplierTableColumnStruct(SupAddress2Col).Mapping) = SupplierTableColumnStruct(SupAddress2Col).Default
-        myNewRows(SupplierTableColumnStruct(SupAddress3Col).Mapping) = SupplierTableColumnStruct(SupAddress3Col).Default
-        myNewRows(SupplierTableColumnStruct(SupPhoneCol).Mapping) = SupplierTableColumnStruct(SupPhoneCol).Default
-        myNewRows(SupplierTableColumnStruct(SupFaxCol).Mapping) = SupplierTableColumnStruct(SupFaxCol).Default
-        myNewRows(SupplierTableColumnStruct(SupContactCol).Mapping) = SupplierTableColumnStruct(SupContactCol).Default
-        myNewRows(SupplierTableColumnStruct(SupMobileCol).Mapping) = SupplierTableColumnStruct(SupMobileCol).Default
-        myNewRows(SupplierTableColumnStruct(SupEmailCol).Mapping) = SupplierTableColumnStruct(SupEmailCol).Default
+        ' Each field is set by its Mapping name when the returned table has a column of that
+        ' name.
+        For i As Integer = SupIDCol To SupEmailCol
+            If myDataTable.Columns.Contains(SupplierTableColumnStruct(i).Mapping) Then myNewRows(SupplierTableColumnStruct(i).Mapping) = SupplierTableColumnStruct(i).Default
+        Next
 
         ' Inserting at Rows.Count puts the default row last, after all loaded suppliers.
         myDataTable.Rows.InsertAt(myNewRows, myDataTable.Rows.Count)
