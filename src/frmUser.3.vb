@@ -6,7 +6,7 @@ Partial Public Class frmUser
 
     Private Sub SaveUser(Optional ByVal filter As Boolean = False)
         DatabaseModule.SqlText = StringTable2.GetString(278408)
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
         Dim rowIndex As Long
         If filter Then
             DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(278626) & txtXSearch.Text.Replace("'", "''") & StringTable2.GetString(278677) & txtXSearch.Text.Replace("'", "''") & StringTable2.GetString(278738)
@@ -39,6 +39,8 @@ Partial Public Class frmUser
             reader.Close()
         Catch ex As Exception
             Dim result As DialogResult = MessageBox.Show(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
         txtXSearch.SelectAll()
     End Sub
