@@ -131,6 +131,7 @@ Partial Class frmUser
         Me.txtConfirmPassword.Location = New System.Drawing.Point(180, 181)
         Me.txtConfirmPassword.MaxLength = 50
         Me.txtConfirmPassword.Name = "txtConfirmPassword"
+        Me.txtConfirmPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtConfirmPassword.Size = New System.Drawing.Size(126, 26)
         Me.txtConfirmPassword.TabIndex = 11
         '
