@@ -142,6 +142,29 @@ Public Class ReceivedTests
         Assert.False(list.DeleteItem.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub TypingTInTheListOpensNoEntryButF5OpensTheFocusedEntryToView()
+        Dim list As frmReceivedMain = ReceivedList()
+        Dim entries As New DataTable()
+        entries.Columns.Add("ReceivedID", GetType(Integer))
+        entries.Columns.Add("ReceivedNo", GetType(String))
+        entries.Columns.Add("CostPrice", GetType(Double))
+        entries.Rows.Add(7, "R7", 1.5)
+        list.GridView.Columns.Clear()
+        list.FilterGridControl.DataSource = entries
+
+        Using answers As New ModalAnswers()
+            WindowActions.KeyPress(ListTable(list), "t"c)
+            Assert.Empty(EntryWindows())
+
+            WindowActions.KeyDown(ListTable(list), Keys.F5)
+        End Using
+
+        Dim entry As frmReceivedDetail = EntryWindows().Single()
+        Assert.True(entry.ReadOnly)
+        Assert.Equal("R7", entry.txtReceivedNo.Text)
+    End Sub
+
     <Theory>
     <InlineData("colQty", False, 4, 25, 5, 10, 0, 0, 100)>
     <InlineData("colQty", True, 0, 25, 5, 10, 0, 10, 0)>
