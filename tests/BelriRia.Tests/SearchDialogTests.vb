@@ -45,6 +45,16 @@ Public Class SearchDialogTests
         Assert.Empty(Application.OpenForms.OfType(Of frmSearchData)())
         Assert.Equal("", DatabaseModule.UserName)
     End Sub
+
+    <Fact>
+    Public Sub EnterOnTheEmptyResultListLeavesTheSearchOpen()
+        ' The search's own SQL is hidden, so it opens with an empty result list and no current cell.
+        Dim search As frmSearchData = Global.BelriRia.My.MyProject.Forms.frmSearchData
+        search.Show()
+
+        Assert.True(WindowActions.KeyDown(search.dgvData, Keys.Enter).SuppressKeyPress)
+        Assert.True(search.Visible)
+    End Sub
 End Class
 
 ''' <summary>

@@ -21,7 +21,8 @@ Public Class SetupTests
     Private ReadOnly _margins As Double() = {AppFlags.Top5Layer1, AppFlags.Top5Layer2, AppFlags.Top6Layer1, AppFlags.Top6Layer2}
     ' SettingsStore keeps the margins under the program's product name.
     Private Shared ReadOnly MarginKey As String = "Software\VB and VBA Program Settings\" & GetType(SettingsStore).Assembly.GetCustomAttribute(Of AssemblyProductAttribute)().Product & "\Margin"
-    Private ReadOnly _savedMargins As String() = {SettingsStore.ReadValue("Margin", "Top5Layer2", Nothing), SettingsStore.ReadValue("Margin", "Top6Layer2", Nothing)}
+    Private Shared ReadOnly MarginNames As String() = {"Top5Layer1", "Top5Layer2", "Top6Layer1", "Top6Layer2"}
+    Private ReadOnly _savedMargins As String() = MarginNames.Select(Function(k) SettingsStore.ReadValue("Margin", k, Nothing)).ToArray()
     ' The start window that closing Backup and Compact brings back reports its layout errors through
     ' the message loop's handler, as it does for the user.
     Private ReadOnly _onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) Return
@@ -38,9 +39,9 @@ Public Class SetupTests
         DatabaseModule.LabelText = _label
         AppFlags.Top5Layer1 = _margins(0) : AppFlags.Top5Layer2 = _margins(1) : AppFlags.Top6Layer1 = _margins(2) : AppFlags.Top6Layer2 = _margins(3)
         Using margin As RegistryKey = Registry.CurrentUser.OpenSubKey(MarginKey, True)
-            For i As Integer = 0 To 1
+            For i As Integer = 0 To 3
                 If margin Is Nothing Then Exit For
-                Dim key As String = {"Top5Layer2", "Top6Layer2"}(i)
+                Dim key As String = MarginNames(i)
                 If _savedMargins(i) Is Nothing Then margin.DeleteValue(key, False) Else margin.SetValue(key, _savedMargins(i))
             Next
         End Using
@@ -384,6 +385,24 @@ Public Class SetupTests
             input.Value = 7.25D
             Raise(input, "OnEnter", EventArgs.Empty)
 
+            Assert.Equal(CStr(7.25), SettingsStore.ReadValue("Margin", box, ""))
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("Top5Layer1")>
+    <InlineData("Top5Layer2")>
+    <InlineData("Top6Layer1")>
+    <InlineData("Top6Layer2")>
+    Public Sub LeavingAMarginBoxKeepsAndSavesTheEditedMargin(ByVal box As String)
+        Using window As New frmSetMargin()
+            Dim input As NumericUpDown = CType(window.Controls.Find("ud" & box, True).Single(), NumericUpDown)
+            window.Show()
+            Raise(input, "OnEnter", EventArgs.Empty)
+            input.Value = 7.25D
+            Raise(input, "OnLeave", EventArgs.Empty)
+
+            Assert.Equal(7.25, CDbl(GetType(AppFlags).GetField(box, BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)))
             Assert.Equal(CStr(7.25), SettingsStore.ReadValue("Margin", box, ""))
         End Using
     End Sub
