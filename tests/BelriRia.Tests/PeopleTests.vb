@@ -132,6 +132,13 @@ Public Class PeopleTests
     End Sub
 
     <Fact>
+    Public Sub TheConfirmPasswordBoxHidesWhatIsTypedAsThePasswordBoxesDo()
+        Using window As New frmUser()
+            Assert.Equal({"*"c, "*"c}, {window.txtPassword.PasswordChar, window.txtConfirmPassword.PasswordChar})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheEmployeeTileOpensTheEmployeeWindowInsideTheMainWindowAndItsCloseButtonClosesIt()
         Dim employees As frmEmployee = WindowActions.OpenedEmployeeWindow(_path)
         Assert.Same(Global.BelriRia.My.MyProject.Forms.frmMain, employees.MdiParent)
