@@ -32,6 +32,7 @@ Partial Public Class frmCashDetail
         cmd.Connection = DatabaseModule.Connection
         cmd.CommandText = DatabaseModule.SqlText
         DatabaseModule.Reader = cmd.ExecuteReader()
+        Try
         ' The row count is read before anything is added, so it gives the index the new line
         ' is expected to take when appended below.
         newRowIndex = dgvDetail.RowCount
@@ -72,12 +73,9 @@ Partial Public Class frmCashDetail
             If If(found, 1, 0) = ResourceReader.ReadInt32(10776) Then
 
                 If AppFlags.IsQuietMode Then
-                    ' This early return closes the reader and disposes the command too,
-                    ' because the shared reader would otherwise stay open for the next call.
+                    ' This early return leaves the reader and command to the Finally below.
                     If If(dgvDetail.RowCount < ResourceReader.ReadInt32(10780), 1, 0) = ResourceReader.ReadInt32(10784) Then
                         MessageBox.Show(StringTable2.GetString(18741), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(10788), MessageBoxButtons), CType(ResourceReader.ReadInt32(10792), MessageBoxIcon))
-                        DatabaseModule.Reader.Close()
-                        cmd.Dispose()
                         txtCode.Text = ""
                         txtCode.Focus()
                         result = ResourceReader.ReadInt32(10796) <> 0
@@ -120,8 +118,10 @@ Partial Public Class frmCashDetail
         End If
 
         ' This runs when no record was found as well; result then keeps its initial value.
+        Finally
         DatabaseModule.Reader.Close()
         cmd.Dispose()
+        End Try
         txtCode.Text = ""
         txtCode.Focus()
 
