@@ -31,10 +31,9 @@ Partial Class frmCashMain
         Cur_Row = Support.ConstantTable.ReadInt32(15256)
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
-                ' Every value is added as text and converted to its column's type, so a value that
-                ' cannot convert throws. The payment code must parse as a Byte (0 to 255),
-                ' otherwise CByte throws.
-                _cashTable.Rows.Add(New Object() {DatabaseModule.Reader(StringTable2.GetString(27322)).ToString, DatabaseModule.Reader(StringTable2.GetString(27341)).ToString, DatabaseModule.Reader(StringTable2.GetString(17092)).ToString, DatabaseModule.Reader(StringTable2.GetString(27406)).ToString, DatabaseModule.Reader(StringTable2.GetString(17178)).ToString, DatabaseModule.Reader(StringTable2.GetString(27452)).ToString, DatabaseModule.Reader(StringTable2.GetString(17201)).ToString, Me.PaymentTypeName(CByte(DatabaseModule.Reader(StringTable2.GetString(17312)).ToString)), DatabaseModule.Reader(StringTable2.GetString(27584)).ToString})
+                ' The number and date values are added as read, so a null one stays empty. The
+                ' payment code must parse as a Byte (0 to 255), otherwise CByte throws.
+                _cashTable.Rows.Add(New Object() {DatabaseModule.Reader(StringTable2.GetString(27322)), DatabaseModule.Reader(StringTable2.GetString(27341)), DatabaseModule.Reader(StringTable2.GetString(17092)).ToString, DatabaseModule.Reader(StringTable2.GetString(27406)).ToString, DatabaseModule.Reader(StringTable2.GetString(17178)), DatabaseModule.Reader(StringTable2.GetString(27452)), DatabaseModule.Reader(StringTable2.GetString(17201)), Me.PaymentTypeName(CByte(DatabaseModule.Reader(StringTable2.GetString(17312)).ToString)), DatabaseModule.Reader(StringTable2.GetString(27584))})
             End If
             Cur_Row += Support.ConstantTable.ReadInt32(15300)
         End While
