@@ -51,6 +51,7 @@ Partial Public Class frmCashMain
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(15392) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         Count = ResourceReader.ReadInt32(15396)
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -65,10 +66,12 @@ Partial Public Class frmCashMain
             End If
             Count = Count + ResourceReader.ReadInt32(15436)
         End While
+        Finally
         ' The reader is closed before the command is released, so the shared connection can run
         ' later commands.
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         ' The search box is cleared only after the query has used its text.
         txtSearch.Text = ""
