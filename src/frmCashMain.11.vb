@@ -58,6 +58,7 @@ Partial Public Class frmCashMain
                 ' The reader lives in the shared DatabaseModule.Reader and is closed at 64, before
                 ' the next statements run.
                 DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+                Try
                 While InstanceHolder109.Invoke(DatabaseModule.Reader)
                     parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(16392))
                     parts(ResourceReader.ReadInt32(16396)) = StringTable2.GetString(32342)
@@ -70,7 +71,9 @@ Partial Public Class frmCashMain
                     DatabaseModule.SqlText = SharedHolder031.Apply(parts)
                     ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
                 End While
+                Finally
                 ReaderCloser.Invoke(DatabaseModule.Reader)
+                End Try
                 sql = DayHolder.Apply(StringTable2.GetString(32478), SlotHolder009.Apply(recordId))
                 ' The second statement runs only when the first one reports success.
                 If ZincHolder.Invoke(_dataBase, sql) Then
