@@ -51,6 +51,7 @@ Partial Public Class frmCashToInvoice
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
 
         Dim c As Long = ResourceReader.ReadInt32(18344)
+        Try
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
                 Dim rows As DataRowCollection = _cashInvoiceTable.Rows
@@ -67,8 +68,10 @@ Partial Public Class frmCashToInvoice
             c += ResourceReader.ReadInt32(18384)
         End While
 
+        Finally
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         txtSearch.Text = ""
         txtSearch.Focus()
