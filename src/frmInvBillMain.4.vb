@@ -57,6 +57,7 @@ Partial Public Class frmInvBillMain
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         nCount = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -75,8 +76,10 @@ Partial Public Class frmInvBillMain
             ' Counts every row read, so with no matches the label shows 0.
             nCount += 1
         End While
+        Finally
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         ' Clearing the box must come after the query is built, because the search value is read
         ' from it.
