@@ -38,7 +38,7 @@ Partial Public Class frmInvBillMain
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
-
+        Try
         count = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -50,9 +50,10 @@ Partial Public Class frmInvBillMain
             ' count.
             count += 1
         End While
-
+        Finally
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         txtSearch.Text = ""
         txtSearch.Focus()
