@@ -50,6 +50,7 @@ Partial Public Class frmInvoiceData
             DatabaseModule.Command.Parameters.AddWithValue("@Search", Trim(txtSearch.Text) & "%")
         End If
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         recordCount = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -66,9 +67,11 @@ Partial Public Class frmInvoiceData
             End If
             recordCount = recordCount + 1
         End While
+        Finally
         ' The reader is closed before the shared connection runs another command.
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
         ' The search box is cleared, so the next search with no new input matches all invoices.
         txtSearch.Text = ""
         txtSearch.Focus()
