@@ -32,6 +32,7 @@ Partial Public Class frmInvoiceData
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
         Dim RecordCount As Long
+        Try
         RecordCount = 0
         Do While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -40,9 +41,11 @@ Partial Public Class frmInvoiceData
             ' Every row read is counted, so the label matches the rows added.
             RecordCount += 1
         Loop
+        Finally
         ' The reader must be closed before the shared connection can run another command.
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
         txtSearch.Text = ""
         txtSearch.Focus()
         lblRecordCount.Text = StringTable2.GetString(29531) & CStr(RecordCount) & StringTable2.GetString(29550)
