@@ -63,18 +63,17 @@ Partial Public Class frmInvoiceData
 
             If DatabaseModule.Reader.HasRows Then
 
-                ' Every value is passed as text and converted to the column's type when the row is
-                ' added; text that cannot convert throws here.
-                _invoiceTable.Rows.Add(DatabaseModule.Reader(StringTable2.GetString(27322)).ToString(), _
-                                       DatabaseModule.Reader(StringTable2.GetString(27341)).ToString(), _
+                ' The typed columns take their values as read, so an empty field stays empty.
+                _invoiceTable.Rows.Add(DatabaseModule.Reader(StringTable2.GetString(27322)), _
+                                       DatabaseModule.Reader(StringTable2.GetString(27341)), _
                                        DatabaseModule.Reader(StringTable2.GetString(17092)).ToString(), _
-                                       DatabaseModule.Reader(StringTable2.GetString(17178)).ToString(), _
+                                       DatabaseModule.Reader(StringTable2.GetString(17178)), _
                                        DatabaseModule.Reader(StringTable2.GetString(27406)).ToString(), _
                                        DatabaseModule.Reader(StringTable2.GetString(32563)).ToString(), _
                                        DatabaseModule.Reader(StringTable2.GetString(32635)).ToString(), _
-                                       DatabaseModule.Reader(StringTable2.GetString(32664)).ToString(), _
-                                       DatabaseModule.Reader(StringTable2.GetString(32714)).ToString(), _
-                                       DatabaseModule.Reader(StringTable2.GetString(27584)).ToString())
+                                       DatabaseModule.Reader(StringTable2.GetString(32664)), _
+                                       DatabaseModule.Reader(StringTable2.GetString(32714)), _
+                                       DatabaseModule.Reader(StringTable2.GetString(27584)))
 
             End If
 
@@ -127,6 +126,7 @@ Partial Public Class frmInvoiceData
         Else
             loSFD = New SaveFileDialog()
             btnSaveFile.Enabled = ResourceReader.ReadInt32(57536) <> 0
+            Try
             With loSFD
                 ' The offered file types depend on the grid's row count.
                 If gvInvoiceData.RowCount < ResourceReader.ReadInt32(57540) Then
@@ -151,7 +151,9 @@ Partial Public Class frmInvoiceData
                 Using Process.Start(loSFD.FileName)
                 End Using
             End If
-            btnSaveFile.Enabled = ResourceReader.ReadInt32(57564) <> 0
+            Finally
+                btnSaveFile.Enabled = ResourceReader.ReadInt32(57564) <> 0
+            End Try
         End If
 
     End Sub
