@@ -46,7 +46,7 @@ Partial Public Class frmQuotationMain
             DatabaseModule.Command.Parameters.AddWithValue("@Search", searchPattern)
         End If
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
-
+        Try
         recordCount = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -54,10 +54,11 @@ Partial Public Class frmQuotationMain
             End If
             recordCount += 1
         End While
-
+        Finally
         ' The reader must be closed before the shared connection can run another command.
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         txtSearch.Text = ""
         txtSearch.Focus()
