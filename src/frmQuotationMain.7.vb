@@ -20,6 +20,7 @@ Partial Public Class frmQuotationMain
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         rowCounter = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -29,7 +30,9 @@ Partial Public Class frmQuotationMain
             End If
             rowCounter = rowCounter + 1
         End While
+        Finally
         DatabaseModule.Reader.Close()
+        End Try
         gridQuotations.DataSource = _quotationTable
         BuildGroupSummaries()
         recordCount = _quotationTable.Rows.Count
