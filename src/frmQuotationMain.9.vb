@@ -36,6 +36,7 @@ Partial Public Class frmQuotationMain
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(107100) Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         ' RowCount counts every row read. It is shown in lblCount.
         RowCount = ResourceReader.ReadInt32(107104)
         While DatabaseModule.Reader.Read()
@@ -44,9 +45,11 @@ Partial Public Class frmQuotationMain
             End If
             RowCount += ResourceReader.ReadInt32(107144)
         End While
+        Finally
         ' The reader is closed before other commands run on the shared connection.
         DatabaseModule.Reader.Close()
         DatabaseModule.Command.Dispose()
+        End Try
 
         Me.txtSearch.Text = ""
         Me.txtSearch.Focus()
