@@ -52,6 +52,7 @@ Partial Public Class frmCustomer
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         rowCount = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -69,8 +70,10 @@ Partial Public Class frmCustomer
             End If
             rowCount += 1
         End While
-        DatabaseModule.Reader.Close()
-        DatabaseModule.Command.Dispose()
+        Finally
+            DatabaseModule.Reader.Close()
+            DatabaseModule.Command.Dispose()
+        End Try
         txtSearch.Text = ""
         txtSearch.Focus()
         lblRecordCount.Text = StringTable2.GetString(29531) & CStr(rowCount) & StringTable2.GetString(29550)
