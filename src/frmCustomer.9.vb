@@ -44,6 +44,7 @@ Partial Public Class frmCustomer
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
+        Try
         Count = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
@@ -56,8 +57,10 @@ Partial Public Class frmCustomer
             End If
             Count += 1
         End While
-        DatabaseModule.Reader.Close()
-        DatabaseModule.Command.Dispose()
+        Finally
+            DatabaseModule.Reader.Close()
+            DatabaseModule.Command.Dispose()
+        End Try
         txtSearchbyName.Text = ""
         txtSearchbyName.Focus()
         lblRecordCount.Text = "" & Count & ""
