@@ -21,6 +21,7 @@ Partial Public Class frmReceivedDetail
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         cmdcrp = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
         DatabaseModule.Reader = cmdcrp.ExecuteReader()
+        Try
         i = 0
         While DatabaseModule.Reader.Read
             If DatabaseModule.Reader.HasRows Then
@@ -31,8 +32,10 @@ Partial Public Class frmReceivedDetail
             End If
             i = i + 1
         End While
-        DatabaseModule.Reader.Close()
-        cmdcrp.Dispose()
+        Finally
+            DatabaseModule.Reader.Close()
+            cmdcrp.Dispose()
+        End Try
         Return _itemTable
     End Function
 End Class
