@@ -16,7 +16,7 @@ Partial Public Class frmCustomer
         ' and never from a previous call's query.
         DatabaseModule.SqlText = StringTable2.GetString(65892)
         Dim dt As DataTable
-        Dim rs As OleDb.OleDbDataReader
+        Dim rs As OleDb.OleDbDataReader = Nothing
         Dim vArray() As String
         Dim count As Integer
         Dim gridView As GridView
@@ -91,6 +91,7 @@ Partial Public Class frmCustomer
             ReceiptPrinter2.Run(CypressHolder.Run(UnitHolder.Run(gridView), StringTable2.GetString(53609)), ResourceReader.ReadInt32(37016) <> 0)
             gridView = GridHolder4.Grid
         Catch ex As Exception
+            If rs IsNot Nothing AndAlso Not rs.IsClosed Then ReaderCloser.Invoke(rs)
             Dim result As DialogResult = CashDrawerLog.Invoke(ConsignmentHolder.Run(ex))
         End Try
         ' This sits outside the Try, so it also runs after a failed load once the error has been
