@@ -29,7 +29,7 @@ Partial Public Class frmEmployee
     Private Sub RefreshEmployeeList(Optional ByVal bysearch As Boolean = False, Optional ByVal FilterValue As Long = 0)
         DatabaseModule.SqlText = StringTable2.GetString(76141)
         Dim Dta As System.Data.DataTable
-        Dim Reader As OleDbDataReader
+        Dim Reader As OleDbDataReader = Nothing
         Dim ParamValue() As String
         Dim RowCount As Integer
         Dim GridView1 As GridView
@@ -86,6 +86,7 @@ Partial Public Class frmEmployee
             ReceiptPrinter2.Apply(CypressHolder.Apply(UnitHolder.Apply(GridView1), StringTable2.GetString(65125)), ResourceReader.ReadInt32(41740) <> 0)
             GridView1 = GridHolder4.Grid
         Catch ex As Exception
+            If Reader IsNot Nothing AndAlso Not Reader.IsClosed Then ReaderCloser.Invoke(Reader)
             Dim AnswerData As System.Windows.Forms.DialogResult = CashDrawerLog.Invoke(ConsignmentHolder.Apply(ex))
         End Try
         Holder114.Apply(Me.ucCl1)
