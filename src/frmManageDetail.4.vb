@@ -12,7 +12,7 @@ Partial Public Class frmManageDetail
     ''' </summary>
     Private Sub LoadDetailGrid(Optional ByVal RechercheAvancee As Boolean = False)
         Dim dt As DataTable
-        Dim dtr As OleDb.OleDbDataReader
+        Dim dtr As OleDb.OleDbDataReader = Nothing
 
         ' SqlText is only assigned inside a matching Case. A Caption matching none of them leaves
         ' SqlText as it was, so the previous query runs again.
@@ -156,6 +156,7 @@ Partial Public Class frmManageDetail
         Catch ex As Exception
             ' Any failure from opening, querying or column setup ends up here. After the message,
             ' the method still goes on to the count, the clearing of the search box and the focus.
+            If dtr IsNot Nothing AndAlso Not dtr.IsClosed Then dtr.Close()
             MsgBox(ex.Message, CType(ResourceReader.ReadInt32(85224), MsgBoxStyle))
         End Try
 
