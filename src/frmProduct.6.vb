@@ -40,7 +40,7 @@ Partial Public Class frmProduct
 
         _productTable = New DataTable()
         ' Rows are added by position, so this column order must match the object arrays below.
-        ' Rows.Add converts each string value to its column's type.
+        ' Rows.Add converts each value to its column's type.
         _productTable.Columns.Add(Support.StringTable2.GetString(8966), GetType(Integer))
         _productTable.Columns.Add(Support.StringTable2.GetString(8985), GetType(String))
         _productTable.Columns.Add(Support.StringTable2.GetString(9004), GetType(String))
@@ -79,9 +79,9 @@ Partial Public Class frmProduct
                 End If
 
                 If blnImages = True Then
-                    _productTable.Rows.Add(New Object() {Support.DatabaseModule.Reader(Support.StringTable2.GetString(8966)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(8985)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(9004)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18529)).ToString(), CDbl(Support.DatabaseModule.Reader(Support.StringTable2.GetString(18510))), CDbl(Support.DatabaseModule.Reader(Support.StringTable2.GetString(9027))), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18495)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18453)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(183478)).ToString(), img})
+                    _productTable.Rows.Add(New Object() {Support.DatabaseModule.Reader(Support.StringTable2.GetString(8966)), Support.DatabaseModule.Reader(Support.StringTable2.GetString(8985)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(9004)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18529)).ToString(), CDbl(Support.DatabaseModule.Reader(Support.StringTable2.GetString(18510))), CDbl(Support.DatabaseModule.Reader(Support.StringTable2.GetString(9027))), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18495)), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18453)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(183478)).ToString(), img})
                 Else
-                    _productTable.Rows.Add(New Object() {Support.DatabaseModule.Reader(Support.StringTable2.GetString(8966)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(8985)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(9004)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18529)).ToString(), CDbl(Support.DatabaseModule.Reader(Support.StringTable2.GetString(18510))), CDbl(Support.DatabaseModule.Reader(Support.StringTable2.GetString(9027))), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18495)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18453)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(183478)).ToString()})
+                    _productTable.Rows.Add(New Object() {Support.DatabaseModule.Reader(Support.StringTable2.GetString(8966)), Support.DatabaseModule.Reader(Support.StringTable2.GetString(8985)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(9004)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18529)).ToString(), CDbl(Support.DatabaseModule.Reader(Support.StringTable2.GetString(18510))), CDbl(Support.DatabaseModule.Reader(Support.StringTable2.GetString(9027))), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18495)), Support.DatabaseModule.Reader(Support.StringTable2.GetString(18453)).ToString(), Support.DatabaseModule.Reader(Support.StringTable2.GetString(183478)).ToString()})
                 End If
             End If
             ' Counts every row read and shows the total in the label.
