@@ -64,11 +64,11 @@ Partial Public Class frmReceivedMain
             If RavenHolder.Invoke(DatabaseModule.Reader) Then
                 Dim rows As DataRowCollection = CommentHolder.Invoke(_receivedTable)
                 rowValues = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(124568))
-                rowValues(ResourceReader.ReadInt32(124572)) = SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(241398)))
+                rowValues(ResourceReader.ReadInt32(124572)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(241398))
                 rowValues(ResourceReader.ReadInt32(124576)) = SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(235954)))
-                rowValues(ResourceReader.ReadInt32(124580)) = SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(235996)))
+                rowValues(ResourceReader.ReadInt32(124580)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(235996))
                 rowValues(ResourceReader.ReadInt32(124584)) = SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(11681)))
-                rowValues(ResourceReader.ReadInt32(124588)) = SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))
+                rowValues(ResourceReader.ReadInt32(124588)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584))
                 Holder1072.Invoke(rows, rowValues)
             End If
             rowCount += ResourceReader.ReadInt32(124592)
