@@ -72,11 +72,13 @@ Partial Public Class frmProduct
             If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 GrdVwTransaction.OptionsPrint.UsePrintStyles = True
-                Dim ps As DevExpress.XtraPrinting.PrintingSystem = New DevExpress.XtraPrinting.PrintingSystem()
-                Dim printTool = New DevExpress.XtraPrinting.PrintableComponentLink(ps)
-                printTool.Component = GrdTransaction
-                printTool.CreateDocument()
-                printTool.PrintingSystem.ExportToPdf(SaveFileDialog1.FileName)
+                Using ps As DevExpress.XtraPrinting.PrintingSystem = New DevExpress.XtraPrinting.PrintingSystem()
+                    Using printTool = New DevExpress.XtraPrinting.PrintableComponentLink(ps)
+                        printTool.Component = GrdTransaction
+                        printTool.CreateDocument()
+                        printTool.PrintingSystem.ExportToPdf(SaveFileDialog1.FileName)
+                    End Using
+                End Using
 
                 ' Opens the exported file in the program associated with its extension.
                 Using pro As System.Diagnostics.Process = Process.Start(SaveFileDialog1.FileName)
