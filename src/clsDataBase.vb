@@ -42,7 +42,9 @@ Public Class clsDataBase
             Dim dr As OleDb.OleDbDataReader = DatabaseModule.Command.ExecuteReader
             Dim dt As New DataTable
             ' Load reads the whole reader, so the grid binds to a filled table.
-            dt.Load(dr)
+            Using dr
+                dt.Load(dr)
+            End Using
             DGV.DataSource = dt
             dt.Dispose()
             DatabaseModule.Connection.Close()
@@ -191,6 +193,7 @@ Public Class clsDataBase
         DatabaseModule.Command.Connection = DatabaseModule.Connection
         DatabaseModule.Command.CommandText = Sql
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
+        Try
         iCount = 1
         If DatabaseModule.Reader.HasRows Then
             While DatabaseModule.Reader.Read
@@ -200,8 +203,10 @@ Public Class clsDataBase
             End While
             iCount = iCount + 1
         End If
+        Finally
         ' Only the reader is closed; the shared connection stays open for the next call.
         DatabaseModule.Reader.Close()
+        End Try
         SetupFormatNew = dt
     End Function
     Public Function SetupFormat(ByVal Sql As String, ByVal sPrefix As String, ByVal sMinus As String, ByVal sYear As String, ByVal sLength As String) As DataTable
@@ -216,6 +221,7 @@ Public Class clsDataBase
         DatabaseModule.Command.Connection = DatabaseModule.Connection
         DatabaseModule.Command.CommandText = Sql
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
+        Try
         iCount = 1
         If DatabaseModule.Reader.HasRows Then
             While DatabaseModule.Reader.Read
@@ -223,7 +229,9 @@ Public Class clsDataBase
             End While
             iCount = iCount + 1
         End If
+        Finally
         DatabaseModule.Reader.Close()
+        End Try
         SetupFormat = dt
     End Function
 
