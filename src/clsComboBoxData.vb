@@ -148,8 +148,11 @@ Public Class clsComboBoxData
         DatabaseModule.Command = New OleDb.OleDbCommand(sql, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader
         Dim myDatatable As New DataTable
+        Try
         myDatatable.Load(DatabaseModule.Reader)
+        Finally
         DatabaseModule.Reader.Close()
+        End Try
         cmbCtrl.ValueMember = strFieldPK
         cmbCtrl.DisplayMember = strFieldName
         cmbCtrl.DataSource = myDatatable
