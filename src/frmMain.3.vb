@@ -26,6 +26,7 @@ Partial Public Class frmMain
             ' they replace whatever those fields held before.
             DatabaseModule.Command = JuniperHolder.Execute(GetString(149265), DatabaseModule.Connection)
             DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            Try
             ' Every row is read, and storedValue is overwritten on each row where RavenHolder is
             ' true, so the last such row wins. If no row qualifies, storedValue keeps its Integer
             ' default of 0 for the comparison in the second block.
@@ -38,8 +39,10 @@ Partial Public Class frmMain
                     storedValue = CInt(AccountHolder2.Execute(RowanHolder.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, GetString(149354))))))
                 End If
             End While
+            Finally
             ReaderCloser.Invoke(DatabaseModule.Reader)
             SlotHolder062.Invoke(DatabaseModule.Command)
+            End Try
         Catch ex As Exception
             ' The message text comes from the exception through ConsignmentHolder. Buttons and
             ' icon are cast from stored integers; CType to an enum does not range-check, so an
