@@ -5,7 +5,7 @@ Partial Public Class frmSearchData
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub LoadSearchResults(Optional ByVal GetRows As Boolean = False)
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
 
         If Not (GetRows And Trim(mtxSearchValue.Text) = "") Then
             Dim SearchValue As String = Replace(mtxSearchValue.Text, "'", "''")
@@ -124,6 +124,7 @@ Partial Public Class frmSearchData
                 End With
                 DatabaseModule.Table.Dispose()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message, CType(ResourceReader.ReadInt32(130388), MsgBoxStyle))
             End Try
 
