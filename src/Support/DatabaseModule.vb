@@ -263,7 +263,7 @@ Module DatabaseModule
         ' -7 gives "-7".
         Dim query As String = StringTable2.GetString(283281) & Trim(Str(RecordID)) & StringTable2.GetString(77669)
         Dim recordCommand As OleDbCommand
-        Dim recordReader As OleDbDataReader
+        Dim recordReader As OleDbDataReader = Nothing
 
         Try
             recordCommand = New OleDbCommand
@@ -288,6 +288,7 @@ Module DatabaseModule
             recordReader.Close()
             recordCommand.Dispose()
         Catch ex As Exception
+            If recordReader IsNot Nothing AndAlso Not recordReader.IsClosed Then recordReader.Close()
             MessageBox.Show(ex.Message)
         End Try
 
