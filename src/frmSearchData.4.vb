@@ -9,7 +9,7 @@ Partial Public Class frmSearchData
     Private Sub HandleLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Runs on Load, before the form is first shown, so FormCloser receives it before any
         ' close.
-        FormCloser.ca84f3509920f3e161260dfef03aade3a(Me)
+        FormCloser.Invoke(Me)
     End Sub
 
     Private Sub HandleCellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)

@@ -14,9 +14,5 @@ Friend NotInheritable Class BatchHolder2
     Friend Shared Function Execute(ByVal box As Object) As Boolean
         Return Invoke(box)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal box As Object) As Boolean
-        Return Invoke(box)
-    End Function
 End Class
 End Namespace

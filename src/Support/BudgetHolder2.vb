@@ -14,9 +14,5 @@ Friend NotInheritable Class BudgetHolder2
     Friend Shared Function Execute(ByVal value As Object, ByVal less As Object) As Object
         Return Invoke(value, less)
     End Function
-
-    Friend Shared Function c72cbf1a803d71a5272c24c821f5a33bc(ByVal value As Object, ByVal less As Object) As Object
-        Return Invoke(value, less)
-    End Function
 End Class
 End Namespace

@@ -18,9 +18,5 @@ Friend NotInheritable Class CellValueReader
     Friend Shared Function Run(ByVal cell As DataGridViewCell) As Object
         Return Invoke(cell)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal cell As DataGridViewCell) As Object
-        Return Invoke(cell)
-    End Function
 End Class
 End Namespace

@@ -18,9 +18,5 @@ Friend NotInheritable Class FormCloser
     Friend Shared Sub Run(ByVal window As Form)
         Invoke(window)
     End Sub
-
-    Friend Shared Sub ca84f3509920f3e161260dfef03aade3a(ByVal window As Form)
-        Invoke(window)
-    End Sub
 End Class
 End Namespace

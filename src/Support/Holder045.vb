@@ -24,9 +24,5 @@ Friend NotInheritable Class Holder045
     Friend Shared Function Run(ByVal control As Object) As String
         Return Invoke(control)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal control As Object) As String
-        Return Invoke(control)
-    End Function
 End Class
 End Namespace

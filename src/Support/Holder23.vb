@@ -30,9 +30,5 @@ Friend NotInheritable Class Holder23
     Friend Shared Function Run(ByVal value As Object) As Double
         Return Invoke(value)
     End Function
-
-    Friend Shared Function c72cbf1a803d71a5272c24c821f5a33bc(ByVal value As Object) As Double
-        Return Invoke(value)
-    End Function
 End Class
 End Namespace

@@ -18,9 +18,5 @@ Friend NotInheritable Class Holder41
     Friend Shared Function Run(ByVal grid As DataGridView) As DataGridViewRowCollection
         Return Invoke(grid)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal grid As DataGridView) As DataGridViewRowCollection
-        Return Invoke(grid)
-    End Function
 End Class
 End Namespace

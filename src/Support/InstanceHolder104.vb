@@ -18,9 +18,5 @@ Friend NotInheritable Class InstanceHolder104
     Friend Shared Function Run(ByVal cells As DataGridViewCellCollection, ByVal index As Integer) As DataGridViewCell
         Return Invoke(cells, index)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal cells As DataGridViewCellCollection, ByVal index As Integer) As DataGridViewCell
-        Return Invoke(cells, index)
-    End Function
 End Class
 End Namespace

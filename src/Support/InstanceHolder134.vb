@@ -18,9 +18,5 @@ Friend NotInheritable Class InstanceHolder134
     Friend Shared Function Run(ByVal row As DataGridViewRow) As DataGridViewCellCollection
         Return Invoke(row)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal row As DataGridViewRow) As DataGridViewCellCollection
-        Return Invoke(row)
-    End Function
 End Class
 End Namespace

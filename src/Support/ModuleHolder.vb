@@ -18,9 +18,5 @@ Friend NotInheritable Class ModuleHolder
     Friend Shared Sub Run(ByVal control As Control, ByVal text As String)
         Invoke(control, text)
     End Sub
-
-    Friend Shared Sub ca84f3509920f3e161260dfef03aade3a(ByVal control As Control, ByVal text As String)
-        Invoke(control, text)
-    End Sub
 End Class
 End Namespace

@@ -18,9 +18,5 @@ Friend NotInheritable Class NoddyHolder
     Friend Shared Function Run(ByVal rows As DataGridViewRowCollection, ByVal index As Integer) As DataGridViewRow
         Return Invoke(rows, index)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal rows As DataGridViewRowCollection, ByVal index As Integer) As DataGridViewRow
-        Return Invoke(rows, index)
-    End Function
 End Class
 End Namespace

@@ -6,9 +6,5 @@ Friend NotInheritable Class ProtectedSelfHolder146
     Friend Shared Sub Invoke(ByVal cell As DataGridViewCell, ByVal value As Object)
         cell.Value = value
     End Sub
-
-    Friend Shared Sub ca84f3509920f3e161260dfef03aade3a(ByVal cell As DataGridViewCell, ByVal value As Object)
-        Invoke(cell, value)
-    End Sub
 End Class
 End Namespace

@@ -23,9 +23,5 @@ Friend NotInheritable Class ReceiptHolder
     Friend Shared Function ToInt(ByVal list As Object) As Integer
         Return Invoke(list)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal list As Object) As Integer
-        Return Invoke(list)
-    End Function
 End Class
 End Namespace

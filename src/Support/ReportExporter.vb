@@ -10,9 +10,5 @@ Friend NotInheritable Class ReportExporter
     Friend Shared Function Execute(ByVal text As String) As Integer
         Return Invoke(text)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal text As String) As Integer
-        Return Invoke(text)
-    End Function
 End Class
 End Namespace

@@ -10,9 +10,5 @@ Friend NotInheritable Class RoundingHolder
     Friend Shared Function Run(ByVal rows As DataGridViewRowCollection) As Integer
         Return Invoke(rows)
     End Function
-
-    Friend Shared Function ca84f3509920f3e161260dfef03aade3a(ByVal rows As DataGridViewRowCollection) As Integer
-        Return Invoke(rows)
-    End Function
 End Class
 End Namespace

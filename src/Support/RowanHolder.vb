@@ -18,9 +18,5 @@ Friend NotInheritable Class RowanHolder
     Friend Shared Function InvokeStatic(ByVal text As String) As Double
         Return Invoke(text)
     End Function
-
-    Friend Shared Function c72cbf1a803d71a5272c24c821f5a33bc(ByVal text As String) As Double
-        Return Invoke(text)
-    End Function
 End Class
 End Namespace

@@ -26,9 +26,5 @@ Friend NotInheritable Class SlotHolder026
     Friend Shared Function Run(ByVal value As Object, ByVal style As String) As String
         Return Invoke(value, style)
     End Function
-
-    Friend Shared Function c72cbf1a803d71a5272c24c821f5a33bc(ByVal value As Object, ByVal style As String) As String
-        Return Invoke(value, style)
-    End Function
 End Class
 End Namespace

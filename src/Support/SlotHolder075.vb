@@ -18,9 +18,5 @@ Friend NotInheritable Class SlotHolder075
     Friend Shared Sub Run(ByVal control As Object, ByVal text As String)
         Invoke(control, text)
     End Sub
-
-    Friend Shared Sub ca84f3509920f3e161260dfef03aade3a(ByVal control As Object, ByVal text As String)
-        Invoke(control, text)
-    End Sub
 End Class
 End Namespace

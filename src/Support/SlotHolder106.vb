@@ -34,9 +34,5 @@ Friend NotInheritable Class SlotHolder106
     Friend Shared Function Run(ByVal left As String, ByVal right As String, ByVal textCompare As Boolean) As Integer
         Return Invoke(left, right, textCompare)
     End Function
-
-    Friend Shared Function c72cbf1a803d71a5272c24c821f5a33bc(ByVal left As String, ByVal right As String, ByVal textCompare As Boolean) As Integer
-        Return Invoke(left, right, textCompare)
-    End Function
 End Class
 End Namespace

@@ -14,9 +14,5 @@ Friend NotInheritable Class StockTransfers
     Friend Shared Function Execute(ByVal first As Object, ByVal second As Object) As Object
         Return Invoke(first, second)
     End Function
-
-    Friend Shared Function c72cbf1a803d71a5272c24c821f5a33bc(ByVal first As Object, ByVal second As Object) As Object
-        Return Invoke(first, second)
-    End Function
 End Class
 End Namespace
