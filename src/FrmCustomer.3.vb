@@ -58,20 +58,20 @@ Partial Public Class frmCustomer
         End If
 
         Try
-            ' The connection is shared through DatabaseModule, so Holder081 runs only when its
+            ' The connection is shared through DatabaseModule, so ConnectionOpener runs only when its
             ' state read matches the configured value.
             condition = YewHolder.Run(DatabaseModule.Connection) = ResourceReader.ReadInt32(36980)
-            If condition Then Holder081.Run(DatabaseModule.Connection)
+            If condition Then ConnectionOpener.Invoke(DatabaseModule.Connection)
             DatabaseModule.Command = JuniperHolder.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
-            rs = ProtectedSelfHolder095.Run(DatabaseModule.Command)
-            dt = SelfHolder137.Invoke()
+            rs = CommandReaderExecutor.Invoke(DatabaseModule.Command)
+            dt = DataTableFactory.Invoke()
             PasswordPolicy.Run(dt, rs)
             GridBinder.Run(gcElgants, dt)
             Dim countLabel As Label = lblCount
             Dim prefix As String = StringTable2.GetString(29531)
             count = DiscountRules.Run(CommentHolder.Run(dt))
-            ModuleHolder.Run(countLabel, InstanceHolder095.Invoke(prefix, SelfHolder062.Invoke(count, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
-            InstanceHolder062.Run(dt)
+            ModuleHolder.Run(countLabel, InstanceHolder095.Invoke(prefix, ValueFormatter.Invoke(count, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
+            ResourceDisposer.Invoke(dt)
             gridView = gvElgants
             ' This runs after GridBinder so the columns looked up by index and by name come from
             ' dt.
@@ -89,14 +89,14 @@ Partial Public Class frmCustomer
             ReceiptPrinter2.Run(CypressHolder.Run(UnitHolder.Run(gridView), StringTable2.GetString(53476)), ResourceReader.ReadInt32(37008) <> 0)
             ReceiptPrinter2.Run(CypressHolder.Run(UnitHolder.Run(gridView), StringTable2.GetString(53573)), ResourceReader.ReadInt32(37012) <> 0)
             ReceiptPrinter2.Run(CypressHolder.Run(UnitHolder.Run(gridView), StringTable2.GetString(53609)), ResourceReader.ReadInt32(37016) <> 0)
-            gridView = GridHolder4.Grid
+            gridView = SharedGridViewHolder.Grid
         Catch ex As Exception
             If rs IsNot Nothing AndAlso Not rs.IsClosed Then ReaderCloser.Invoke(rs)
             Dim result As DialogResult = CashDrawerLog.Invoke(ConsignmentHolder.Run(ex))
         End Try
         ' This sits outside the Try, so it also runs after a failed load once the error has been
         ' handled.
-        Holder114.Run(CurrentCompany)
+        TextResetter.Invoke(CurrentCompany)
     End Sub
 #End Region
 End Class

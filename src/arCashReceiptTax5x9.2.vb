@@ -43,9 +43,9 @@ Partial Public Class arCashReceiptTax5x9
         ' The test is strictly greater than, so an index equal to the limit still takes the Else
         ' branch.
         If _fetchIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Current.Rows) Then
-            Support.InstanceHolder015.SetVisible(eArgs, Support.ResourceReader.ReadInt32(149812) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(149812) <> 0)
         Else
-            Support.InstanceHolder015.SetVisible(eArgs, Support.ResourceReader.ReadInt32(149816) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(149816) <> 0)
         End If
     End Sub
 
@@ -68,15 +68,15 @@ Partial Public Class arCashReceiptTax5x9
         Support.FlightHolder.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149836)))
         Support.CreditNotes.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149840)))
         Support.CassiaHolder.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149844)))
-        Support.ProtectedSelfHolder019.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149848)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149848)))
         ' PrinterMode is read once here, so a change to it during this call has no effect until
         ' the next time page settings are applied.
         Dim printerMode As Integer = Support.AppFlags.PrinterMode
         If printerMode = Support.ResourceReader.ReadInt32(149852) Then
             Support.ContextMenu.SetValue(settings, Support.ResourceReader.ReadInt32(149856))
-            Support.Holder1142.SetValue(Support.VervainHolder.GetPageSettings(Me), Support.ResourceReader.ReadInt32(149860))
+            Support.PaperKindSetter.Invoke(Support.VervainHolder.GetPageSettings(Me), Support.ResourceReader.ReadInt32(149860))
             Support.ZephyrHolder.SetValue(settings, Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149864)))
-            Support.Holder098.SetValue(settings, Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149868)))
+            Support.PaperWidthSetter.Invoke(settings, Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149868)))
         End If
         settings = Support.PageSettingsHolder.PageSettings
         ' Every receipt and bank field is blanked so that no text from an earlier receipt stays in

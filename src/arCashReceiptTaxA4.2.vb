@@ -88,9 +88,9 @@ Partial Public Class arCashReceiptTaxA4
         If _cashReceiptId > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.ReceiptData.Rows) Then
             ' The two branches differ only in which stored value feeds the flag. Any nonzero value
             ' gives True and zero gives False.
-            Support.InstanceHolder015.SetVisible(eArgs, Support.ResourceReader.ReadInt32(153580) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(153580) <> 0)
         Else
-            Support.InstanceHolder015.SetVisible(eArgs, Support.ResourceReader.ReadInt32(153584) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(153584) <> 0)
         End If
     End Sub
 

@@ -35,7 +35,7 @@ Partial Public Class arCashReceiptTaxA4
             If cond Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.Mode)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(153872) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' This is the same test as in the outer If, but with the string from
                 ' StringTable2 in place of RecordStore.Product.Mode.

@@ -54,9 +54,9 @@ Partial Public Class arCashReceiptTaxA5
         ' The test is strict: a total equal to the limit still takes the Else branch, and only a
         ' total past it selects the first flag.
         If _pageCount > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.Value) Then
-            Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(157080) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(157080) <> 0)
         Else
-            Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(157084) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(157084) <> 0)
         End If
     End Sub
 

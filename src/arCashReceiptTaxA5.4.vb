@@ -60,7 +60,7 @@ Partial Public Class arCashReceiptTaxA5
             If blnCondicion Then
                 InstanceHolder113.Apply(picture01, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picture01, ResourceReader.ReadInt32(157352) <> 0)
-                AssetHolder2.Apply(picture01)
+                PictureZoomSetter.Invoke(picture01)
             Else
                 blnCondicion = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If blnCondicion Then

@@ -41,9 +41,9 @@ Partial Public Class arInvBillA4
         ' takes effect on the next record. Once the count passes the limit, one flag is passed to
         ' e; otherwise the other is.
         If _fetchCount > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.RecordLimit) Then
-            Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(161892) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(161892) <> 0)
         Else
-            Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(161896) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(161896) <> 0)
         End If
     End Sub
 
@@ -65,16 +65,16 @@ Partial Public Class arInvBillA4
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161916)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161920)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161924)))
-        Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161928)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161928)))
         ' Orientation is set before the paper kind is chosen.
         Support.ContextMenu.Invoke(settings, CType(Support.ResourceReader.ReadInt32(161932), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only the values 0 and 1 choose a paper kind. Any other value leaves the paper kind as it
         ' already was.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Settings.PaperSize)
             Case 0
-                Support.Holder1142.Invoke(settings, CType(Support.ResourceReader.ReadInt32(161936), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(settings, CType(Support.ResourceReader.ReadInt32(161936), System.Drawing.Printing.PaperKind))
             Case 1
-                Support.Holder1142.Invoke(settings, CType(Support.ResourceReader.ReadInt32(161940), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(settings, CType(Support.ResourceReader.ReadInt32(161940), System.Drawing.Printing.PaperKind))
         End Select
         settings = Support.PageSettingsHolder.PageSettings
         ' Blanking these fields at page start means a field that is not filled for this page shows

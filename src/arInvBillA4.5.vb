@@ -32,7 +32,7 @@ Partial Public Class arInvBillA4
                 Holder0452.Invoke(TextBox1, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(162168), CType(ResourceReader.ReadInt32(162172), FontStyle)))
         End Select
 
-        ' Only the path that sets the logo and calls AssetHolder2 leaves TextBox17, txtInstAddr1,
+        ' Only the path that sets the logo and calls PictureZoomSetter leaves TextBox17, txtInstAddr1,
         ' TextBox23 and TextBox44 untouched by InstanceHolder126. The unchecked path and the outer
         ' else path both pass those four boxes values from InstanceHolder108, but each reads its
         ' own ResourceReader entries.
@@ -40,9 +40,9 @@ Partial Public Class arInvBillA4
             If BoolConverter.Invoke(ReportContext.ActiveDocument.Parmeter.chkShowLogo) Then
                 InstanceHolder113.Invoke(Label14, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(Label14, ResourceReader.ReadInt32(162176) <> 0)
-                AssetHolder2.Invoke(Label14)
+                PictureZoomSetter.Invoke(Label14)
             Else
-                ' Both this path and the outer else end with RouteHolder rather than AssetHolder2.
+                ' Both this path and the outer else end with RouteHolder rather than PictureZoomSetter.
                 ' When the second SlotHolder115 check fails, both fall back to
                 ' LogoImageHolder.LogoImage.
                 If SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
@@ -248,7 +248,7 @@ Partial Public Class arInvBillA4
         ' Only the unchecked branch passes txtDayMetInvDisshow to Holder009. The checked branch
         ' leaves that control as it is.
         If BoolConverter.Invoke(fre.ChkDateInvoShowMet) Then
-            ProtectedSelfHolder040.Invoke(txtDayMetInvDis, DayHolder.Call(String.Empty, InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(fre.dtpInvoicesMetDisp)))), CType(ResourceReader.ReadInt32(162664), DateFormat))))
+            ProtectedSelfHolder040.Invoke(txtDayMetInvDis, DayHolder.Call(String.Empty, InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(fre.dtpInvoicesMetDisp)))), CType(ResourceReader.ReadInt32(162664), DateFormat))))
             Holder009.Invoke(txtDayMetInvDis, ResourceReader.ReadInt32(162668) <> 0)
         Else
             Holder009.Invoke(txtDayMetInvDis, ResourceReader.ReadInt32(162672) <> 0)
@@ -269,7 +269,7 @@ Partial Public Class arInvBillA4
             Holder009.Invoke(TextBox151, ResourceReader.ReadInt32(162704) <> 0)
             Holder009.Invoke(txtInvoiceDocNo, ResourceReader.ReadInt32(162708) <> 0)
         End If
-        fre = InvoiceDetailFormHolder2.InvoiceDetailForm
+        fre = InvBillDetailFormHolder.InvoiceDetailForm
     End Sub
 
 End Class

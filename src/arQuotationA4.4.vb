@@ -93,7 +93,7 @@ Partial Public Class arQuotationA4
             Me.lblOptionB6.Visible = ResourceReader.ReadInt32(168532) <> 0
         End If
 
-        fQuotationDetail = QuotationDetailFormHolder067.QuotationDetailForm
+        fQuotationDetail = QuotationDetailFormHolder.QuotationDetailForm
 
         If ReportContext.ActiveDocument.QuotationDetail.cboQuotationType.SelectedIndex = ResourceReader.ReadInt32(168536) Then
             Me.lblDocumentTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtDocumentNumber.Text & StringTable2.GetString(10647)

@@ -35,7 +35,7 @@ Partial Public Class arQuotationA401
                 ' settings they were designed with.
                 InstanceHolder113.Run(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Run(picLogo, ResourceReader.ReadInt32(171720) <> 0)
-                AssetHolder2.Run(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' When the print-logo box is unticked, a second name from the string table is
                 ' tested instead of the logo file name.
@@ -232,11 +232,11 @@ Partial Public Class arQuotationA401
         ProtectedSelfHolder040.Run(txtFaxNumber, DayHolder.Invoke("", Holder045.Run(quotationForm.txtFax)))
 
         'Dates
-        ProtectedSelfHolder040.Run(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(172188), DateFormat))))
+        ProtectedSelfHolder040.Run(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(172188), DateFormat))))
         ' The order date goes straight to formatting, skipping the chain that the quotation and
         ' delivery dates pass through. Each of the three dates takes its own DateFormat value.
         ProtectedSelfHolder040.Run(txtOrderDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Run(quotationForm.dtpOrderDate), CType(ResourceReader.ReadInt32(172192), DateFormat))))
-        ProtectedSelfHolder040.Run(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDeliveryDate)))), CType(ResourceReader.ReadInt32(172196), DateFormat))))
+        ProtectedSelfHolder040.Run(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDeliveryDate)))), CType(ResourceReader.ReadInt32(172196), DateFormat))))
         ProtectedSelfHolder040.Run(txtTerms, DayHolder.Invoke("", Holder045.Run(quotationForm.txtTerms)))
 
         'Visibility
@@ -267,7 +267,7 @@ Partial Public Class arQuotationA401
         Else
             Holder009.Run(lblTerms, ResourceReader.ReadInt32(172228) <> 0)
         End If
-        quotationForm = QuotationDetailFormHolder067.QuotationDetailForm
+        quotationForm = QuotationDetailFormHolder.QuotationDetailForm
     End Sub
 
 #End Region

@@ -53,9 +53,9 @@ Partial Public Class arQuotationA401
 		' the rest get another. Both flags are read from resources, so the condition alone does
 		' not say which rows are shown.
 		If _pageIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Options.RowLimit) Then
-			Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(171532) <> 0)
+			Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(171532) <> 0)
 		Else
-			Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(171536) <> 0)
+			Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(171536) <> 0)
 		End If
 	End Sub
 
@@ -66,15 +66,15 @@ Partial Public Class arQuotationA401
 		Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171540)))
 		Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171544)))
 		Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171548)))
-		Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171552)))
+		Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171552)))
 		Support.ContextMenu.Invoke(settings, Support.ResourceReader.ReadInt32(171556))
-		' Only PaperType results 0 and 1 call Holder1142. Any other value skips it, so that
+		' Only PaperType results 0 and 1 call PaperKindSetter. Any other value skips it, so that
 		' setting keeps whatever it held when the report started.
 		Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Options.PaperType)
 			Case 0
-				Support.Holder1142.Invoke(settings, Support.ResourceReader.ReadInt32(171560))
+				Support.PaperKindSetter.Invoke(settings, Support.ResourceReader.ReadInt32(171560))
 			Case 1
-				Support.Holder1142.Invoke(settings, Support.ResourceReader.ReadInt32(171564))
+				Support.PaperKindSetter.Invoke(settings, Support.ResourceReader.ReadInt32(171564))
 		End Select
 		settings = Support.PageSettingsHolder.PageSettings
 		' Every text box gets the same empty argument before any data is fetched, including the

@@ -77,15 +77,15 @@ Partial Public Class arQuotationA402
         FlightHolder.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174824)))
         CreditNotes.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174828)))
         CassiaHolder.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174832)))
-        ProtectedSelfHolder019.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174836)))
+        BottomMarginSetter.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174836)))
         Support.ContextMenu.Invoke(c, CType(ConstantTable.GetValue(174840), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only results 0 and 1 set a paper kind. Any other value leaves the paper size as it was
         ' before this handler ran, so a new tax mode needs its own Case here.
         Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.Params.CodeTypeTaxSQL)
             Case 0
-                Holder1142.Invoke(c, CType(ConstantTable.GetValue(174844), System.Drawing.Printing.PaperKind))
+                PaperKindSetter.Invoke(c, CType(ConstantTable.GetValue(174844), System.Drawing.Printing.PaperKind))
             Case 1
-                Holder1142.Invoke(c, CType(ConstantTable.GetValue(174848), System.Drawing.Printing.PaperKind))
+                PaperKindSetter.Invoke(c, CType(ConstantTable.GetValue(174848), System.Drawing.Printing.PaperKind))
         End Select
         c = PageSettingsHolder.PageSettings
         ' Each run starts with these boxes empty. A box missing from this list keeps whatever text

@@ -83,7 +83,7 @@ Partial Public Class arQuotationA402
             Me.lnAccount1.Visible = ResourceReader.ReadInt32(174988) <> 0
             Me.lnAccount2.Visible = ResourceReader.ReadInt32(174992) <> 0
         End If
-        fDoc = QuotationDetailFormHolder067.QuotationDetailForm
+        fDoc = QuotationDetailFormHolder.QuotationDetailForm
         docType = ReportContext.ActiveDocument.TheCurrentQuotation.cboDocType.SelectedIndex
         ' The title wraps the quotation number between a prefix that depends on the document type
         ' and a shared suffix.

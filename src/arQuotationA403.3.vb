@@ -76,7 +76,7 @@ Partial Public Class arQuotationA403
             If oldDateFont IsNot Nothing Then oldDateFont.Dispose()
         End If
 
-        objParent = QuotationDetailFormHolder067.QuotationDetailForm
+        objParent = QuotationDetailFormHolder.QuotationDetailForm
         Select Case ReportContext.ActiveDocument.QuotationDetail.cboDocumentType.SelectedIndex
             Case ResourceReader.ReadInt32(178240)
                 lblTitle.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.QuotationDetail.txtQuotationNumber.Text & StringTable2.GetString(10647)

@@ -27,7 +27,7 @@ Partial Public Class arQuotationA403
             If flag Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(178244) <> 0)
-                AssetHolder2.Apply(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' With the logo turned off, a second file named in the string table is checked.
                 ' When it passes, that file is loaded as the logo.
@@ -229,9 +229,9 @@ Partial Public Class arQuotationA403
         ProtectedSelfHolder040.Apply(txtFooter, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtFooterNote)))
 
         'Dates
-        ProtectedSelfHolder040.Apply(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(178712), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(178712), DateFormat))))
         ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(quotationForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(178716), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtValidityDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpValidityDate)))), CType(ResourceReader.ReadInt32(178720), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtValidityDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpValidityDate)))), CType(ResourceReader.ReadInt32(178720), DateFormat))))
         ProtectedSelfHolder040.Apply(txtValidity, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtValidity)))
 
         'Visibilite
@@ -261,7 +261,7 @@ Partial Public Class arQuotationA403
         Else
             Holder009.Apply(txtStamp, ResourceReader.ReadInt32(178752) <> 0)
         End If
-        quotationForm = QuotationDetailFormHolder067.QuotationDetailForm
+        quotationForm = QuotationDetailFormHolder.QuotationDetailForm
     End Sub
 #End Region
 

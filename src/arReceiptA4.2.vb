@@ -75,9 +75,9 @@ Partial Public Class arReceiptA4
         If _intState > KestrelHolder.GetLimit(ReportContext.ActiveDocument.sysDoc.NoOfLinesGrid) Then
             ' Both branches pass the same fetch arguments. Only the flag differs, and it is true
             ' when the value read is nonzero.
-            InstanceHolder015.SetVisible(eArgs, ResourceReader.ReadInt32(181680) <> 0)
+            FetchEofSetter.Invoke(eArgs, ResourceReader.ReadInt32(181680) <> 0)
         Else
-            InstanceHolder015.SetVisible(eArgs, ResourceReader.ReadInt32(181684) <> 0)
+            FetchEofSetter.Invoke(eArgs, ResourceReader.ReadInt32(181684) <> 0)
         End If
     End Sub
 

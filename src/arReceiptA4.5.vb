@@ -53,9 +53,9 @@ Partial Public Class arReceiptA4
 
         ' _resourceKey decides which reference field is used. The first-reference branch is tested
         ' first. If neither branch matches, txtReference is left unchanged.
-        If (_resourceKey = ResourceReader.ReadInt32(182016)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtFirstReference)), "", ResourceReader.ReadInt32(182020) <> 0) = ResourceReader.ReadInt32(182024), 1, 0) = ResourceReader.ReadInt32(182028)) Then
+        If (_resourceKey = ResourceReader.ReadInt32(182016)) And (If(SlotHolder106.Apply(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtFirstReference)), "", ResourceReader.ReadInt32(182020) <> 0) = ResourceReader.ReadInt32(182024), 1, 0) = ResourceReader.ReadInt32(182028)) Then
             TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtFirstReference))
-        ElseIf (If(_resourceKey = ResourceReader.ReadInt32(182032), 1, 0) = ResourceReader.ReadInt32(182036)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtSecondReference)), "", ResourceReader.ReadInt32(182040) <> 0) = ResourceReader.ReadInt32(182044), 1, 0) = ResourceReader.ReadInt32(182048)) Then
+        ElseIf (If(_resourceKey = ResourceReader.ReadInt32(182032), 1, 0) = ResourceReader.ReadInt32(182036)) And (If(SlotHolder106.Apply(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtSecondReference)), "", ResourceReader.ReadInt32(182040) <> 0) = ResourceReader.ReadInt32(182044), 1, 0) = ResourceReader.ReadInt32(182048)) Then
             TextSetter.Invoke(Me.txtReference, Holder045.Invoke(ReportContext.ActiveDocument.Invoice.txtSecondReference))
         End If
 
@@ -63,7 +63,7 @@ Partial Public Class arReceiptA4
             If BoolConverter.Invoke(ReportContext.ActiveDocument.Invoice.chkShowLogo) Then
                 InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(182052) <> 0)
-                AssetHolder2.Invoke(Me.picLogo)
+                PictureZoomSetter.Invoke(Me.picLogo)
             Else
                 ' This falls back first to a second image path and then to
                 ' LogoImageHolder.LogoImage, so picLogo always gets an image on this branch.
@@ -225,7 +225,7 @@ Partial Public Class arReceiptA4
         ProtectedSelfHolder040.Invoke(Me.txtBankName, DayHolder.Apply("", Holder045.Invoke(invoice._bankComboBox)))
         ' The due date passes through more conversions than the invoice date on the next line
         ' before formatting. Each date uses its own configured DateFormat entry.
-        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoice.dtpDueDate)))), CType(ResourceReader.ReadInt32(182520), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoice.dtpDueDate)))), CType(ResourceReader.ReadInt32(182520), DateFormat))))
         ProtectedSelfHolder040.Invoke(Me.txtInvDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(invoice.dtpInvoiceDate), CType(ResourceReader.ReadInt32(182524), DateFormat))))
         ProtectedSelfHolder040.Invoke(Me.txtPhone, DayHolder.Apply("", Holder045.Invoke(invoice.txtPhone)))
 

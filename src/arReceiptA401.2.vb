@@ -74,10 +74,10 @@ Partial Public Class arReceiptA401
         If _rowCount > _recordCount Then
             ' Only the result of comparing the read value with zero reaches SetVisible, so every
             ' non-zero value acts the same.
-            Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(185508) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(185508) <> 0)
 
         Else
-            Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(185512) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(185512) <> 0)
         End If
     End Sub
 

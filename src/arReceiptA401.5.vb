@@ -94,11 +94,11 @@ Partial Public Class arReceiptA401
         ' Header note 1 is used when _resourceKey matches one resource value and the note's test
         ' passes. Note 2 is tried only when that fails. If neither applies, lblHeaderNote is not
         ' touched and keeps its designed text.
-        flag = (_resourceKey = ResourceReader.ReadInt32(185840)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote1)), "", ResourceReader.ReadInt32(185844) <> 0) = ResourceReader.ReadInt32(185848), 1, 0) = ResourceReader.ReadInt32(185852))
+        flag = (_resourceKey = ResourceReader.ReadInt32(185840)) And (If(SlotHolder106.Apply(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote1)), "", ResourceReader.ReadInt32(185844) <> 0) = ResourceReader.ReadInt32(185848), 1, 0) = ResourceReader.ReadInt32(185852))
         If flag Then
             TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote1))
         Else
-            flag = (If(_resourceKey = ResourceReader.ReadInt32(185856), 1, 0) = ResourceReader.ReadInt32(185860)) And (If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote2)), "", ResourceReader.ReadInt32(185864) <> 0) = ResourceReader.ReadInt32(185868), 1, 0) = ResourceReader.ReadInt32(185872))
+            flag = (If(_resourceKey = ResourceReader.ReadInt32(185856), 1, 0) = ResourceReader.ReadInt32(185860)) And (If(SlotHolder106.Apply(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote2)), "", ResourceReader.ReadInt32(185864) <> 0) = ResourceReader.ReadInt32(185868), 1, 0) = ResourceReader.ReadInt32(185872))
             If flag Then TextSetter.Invoke(lblHeaderNote, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderNote2))
         End If
 
@@ -113,7 +113,7 @@ Partial Public Class arReceiptA401
             If check Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(185876) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 check = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If check Then
@@ -303,7 +303,7 @@ Partial Public Class arReceiptA401
         ' The receipt date goes through several conversions before formatting, while the cheque
         ' date is formatted straight from its picker. Each uses its own DateFormat read from
         ' resources.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(detailForm.dtpReceiptDate)))), CType(ResourceReader.ReadInt32(186344), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(detailForm.dtpReceiptDate)))), CType(ResourceReader.ReadInt32(186344), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(detailForm._datePaidPicker), CType(ResourceReader.ReadInt32(186348), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(detailForm.txtRemarks)))
 

@@ -69,7 +69,7 @@ Partial Public Class arReceiptA402
         lblFileNumber.Text = Support.StringTable2.GetString(232)
         ' Relies on the same active document and current module that chose the paper size
         ' above.
-        txtValue.Text = Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CurrentModule.ValueText))
+        txtValue.Text = Support.SpaceTrimmer.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CurrentModule.ValueText))
     End Sub
 
 End Class

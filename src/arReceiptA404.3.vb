@@ -14,9 +14,9 @@ Partial Public Class arReceiptA404
         _detailRowIndex = _detailRowIndex + Support.ResourceReader.ReadInt32(197792)
         ' The check is strict, so a row index equal to the limit still takes the Else branch.
         If _detailRowIndex > _pageLimit Then
-            Support.InstanceHolder015.Invoke(eArgs, Support.ResourceReader.ReadInt32(197796) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(197796) <> 0)
         Else
-            Support.InstanceHolder015.Invoke(eArgs, Support.ResourceReader.ReadInt32(197800) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(197800) <> 0)
         End If
     End Sub
 
@@ -37,21 +37,21 @@ Partial Public Class arReceiptA404
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197820)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197824)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197828)))
-        Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197832)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197832)))
         Support.ContextMenu.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197836), DataDynamics.ActiveReports.Document.PageOrientation))
 
         ' There is no Case Else, so any other format value leaves the paper kind and the extra
         ' size values unchanged.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Current.PaperFormat)
             Case 0
-                Support.Holder1142.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197840), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197840), System.Drawing.Printing.PaperKind))
             Case 1
-                Support.Holder1142.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197844), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197844), System.Drawing.Printing.PaperKind))
             Case 2
-                Support.Holder1142.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197848), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197848), System.Drawing.Printing.PaperKind))
                 ' Only format 2 sets these two extra values, on top of its paper kind.
                 Support.ZephyrHolder.Invoke(rptPageSettings, Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197852)))
-                Support.Holder098.Invoke(rptPageSettings, Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197856)))
+                Support.PaperWidthSetter.Invoke(rptPageSettings, Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197856)))
         End Select
 
         rptPageSettings = Support.PageSettingsHolder.PageSettings
@@ -93,7 +93,7 @@ Partial Public Class arReceiptA404
         Support.ProtectedSelfHolder040.Invoke(Field33, "")
         Support.ProtectedSelfHolder040.Invoke(Field34, "")
         Support.ProtectedSelfHolder040.Invoke(TitleLabel, Support.StringTable2.GetString(232))
-        Support.TextSetter.Invoke(CompanyLabel, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.CompanyName)))
+        Support.TextSetter.Invoke(CompanyLabel, Support.SpaceTrimmer.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.CompanyName)))
     End Sub
 
 End Class

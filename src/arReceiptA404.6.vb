@@ -101,14 +101,14 @@ Partial Public Class arReceiptA404
 
         ' In VB "=" binds tighter than "And", so this reads as (_reportSeed = value) And (content
         ' test). And does not short-circuit, so both operands always run. The test runs on the
-        ' SlotHolder070 form of txtContent1, but the raw Holder045 text is what gets printed.
-        showBlock = _reportSeed = ResourceReader.ReadInt32(198156) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent1)), "", ResourceReader.ReadInt32(198160) <> 0) = ResourceReader.ReadInt32(198164), 1, 0) = ResourceReader.ReadInt32(198168))
+        ' SpaceTrimmer form of txtContent1, but the raw Holder045 text is what gets printed.
+        showBlock = _reportSeed = ResourceReader.ReadInt32(198156) And (If(SlotHolder106.Execute(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent1)), "", ResourceReader.ReadInt32(198160) <> 0) = ResourceReader.ReadInt32(198164), 1, 0) = ResourceReader.ReadInt32(198168))
         If showBlock Then
             TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent1))
         Else
             ' This is tried only when the txtContent1 test fails. If this test also fails,
             ' txtContent is not written.
-            showBlock = (If(_reportSeed = ResourceReader.ReadInt32(198172), 1, 0) = ResourceReader.ReadInt32(198176)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent2)), "", ResourceReader.ReadInt32(198180) <> 0) = ResourceReader.ReadInt32(198184), 1, 0) = ResourceReader.ReadInt32(198188))
+            showBlock = (If(_reportSeed = ResourceReader.ReadInt32(198172), 1, 0) = ResourceReader.ReadInt32(198176)) And (If(SlotHolder106.Execute(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent2)), "", ResourceReader.ReadInt32(198180) <> 0) = ResourceReader.ReadInt32(198184), 1, 0) = ResourceReader.ReadInt32(198188))
             If showBlock Then
                 TextSetter.Invoke(txtContent, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtContent2))
             End If
@@ -125,7 +125,7 @@ Partial Public Class arReceiptA404
             If flag Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(198192) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' The fallback order is the file named by string 295691 in the same folder, then
                 ' LogoImageHolder.LogoImage.
@@ -331,7 +331,7 @@ Partial Public Class arReceiptA404
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Execute("", Holder045.Invoke(detailForm.txtAmountInWords)))
         ' The issue date passes through three conversions before formatting, while the due date is
         ' formatted straight from its picker. Each uses its own format code read at run time.
-        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(detailForm.dtpIssueDate)))), ResourceReader.ReadInt32(198660))))
+        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(detailForm.dtpIssueDate)))), ResourceReader.ReadInt32(198660))))
         ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(detailForm.dtpDueDate), ResourceReader.ReadInt32(198664))))
         ProtectedSelfHolder040.Invoke(txtCashier, DayHolder.Execute("", Holder045.Invoke(detailForm.txtCashier)))
 

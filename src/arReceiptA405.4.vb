@@ -90,11 +90,11 @@ Partial Public Class arReceiptA405
         ' The order number is tried first. The quotation number is checked only when the
         ' order-number condition fails, so an order number always wins when both qualify. If
         ' neither qualifies, txtOrderReference is left as it was.
-        blnCondition = (_reportCode = ResourceReader.ReadInt32(201244)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNo)), "", ResourceReader.ReadInt32(201248) <> 0) = ResourceReader.ReadInt32(201252), 1, 0) = ResourceReader.ReadInt32(201256))
+        blnCondition = (_reportCode = ResourceReader.ReadInt32(201244)) And (If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNo)), "", ResourceReader.ReadInt32(201248) <> 0) = ResourceReader.ReadInt32(201252), 1, 0) = ResourceReader.ReadInt32(201256))
         If blnCondition Then
             TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtOrderNo))
         Else
-            blnCondition = (If(_reportCode = ResourceReader.ReadInt32(201260), 1, 0) = ResourceReader.ReadInt32(201264)) And (If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtQuotationNo)), "", ResourceReader.ReadInt32(201268) <> 0) = ResourceReader.ReadInt32(201272), 1, 0) = ResourceReader.ReadInt32(201276))
+            blnCondition = (If(_reportCode = ResourceReader.ReadInt32(201260), 1, 0) = ResourceReader.ReadInt32(201264)) And (If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtQuotationNo)), "", ResourceReader.ReadInt32(201268) <> 0) = ResourceReader.ReadInt32(201272), 1, 0) = ResourceReader.ReadInt32(201276))
             If blnCondition Then
                 TextSetter.Invoke(Me.txtOrderReference, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtQuotationNo))
             End If
@@ -109,10 +109,10 @@ Partial Public Class arReceiptA405
             blnResult = BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkPrintLogo)
             If blnResult Then
                 ' The image is loaded from the same joined path that was tested just above. Only
-                ' this path calls AssetHolder2; the two fallbacks call RouteHolder instead.
+                ' this path calls PictureZoomSetter; the two fallbacks call RouteHolder instead.
                 InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(201280) <> 0)
-                AssetHolder2.Invoke(Me.picLogo)
+                PictureZoomSetter.Invoke(Me.picLogo)
             Else
                 blnResult = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If blnResult Then
@@ -284,9 +284,9 @@ Partial Public Class arReceiptA405
         ProtectedSelfHolder040.Invoke(Me.txtTaxNumber, DayHolder.Call("", RecordStore.Product.TaxNumber))
         blnResult = (If(RecordStore.Product.SingleLineAddress, 1, 0) = ResourceReader.ReadInt32(201732))
         If blnResult Then
-            ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, InstanceHolder095.Call(TextConverter.Invoke(Me.txtAddressBlock), StringTable2.GetString(326298), SlotHolder070.Invoke(TextConverter.Invoke(Me.txtTaxNumber))))
+            ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, InstanceHolder095.Call(TextConverter.Invoke(Me.txtAddressBlock), StringTable2.GetString(326298), SpaceTrimmer.Invoke(TextConverter.Invoke(Me.txtTaxNumber))))
         Else
-            ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, InstanceHolder095.Call(TextConverter.Invoke(Me.txtAddressBlock), StringTable2.GetString(326349), SlotHolder070.Invoke(TextConverter.Invoke(Me.txtTaxNumber))))
+            ProtectedSelfHolder040.Invoke(Me.txtAddressBlock, InstanceHolder095.Call(TextConverter.Invoke(Me.txtAddressBlock), StringTable2.GetString(326349), SpaceTrimmer.Invoke(TextConverter.Invoke(Me.txtTaxNumber))))
         End If
         ' The form reference is cached once so the customer, invoice and date fields below all
         ' read from the same instance.
@@ -314,7 +314,7 @@ Partial Public Class arReceiptA405
         End If
         ProtectedSelfHolder040.Invoke(Me.txtShipTo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtShipToAddress)))
         ProtectedSelfHolder040.Invoke(Me.txtRemarks, DayHolder.Call("", Holder045.Invoke(frmMaster.txtRemarksEntry)))
-        ProtectedSelfHolder040.Invoke(Me.txtInvoiceDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frmMaster.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(201752), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtInvoiceDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frmMaster.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(201752), DateFormat))))
         ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frmMaster.dtpDueDate), CType(ResourceReader.ReadInt32(201756), DateFormat))))
         ProtectedSelfHolder040.Invoke(Me.txtReferenceNo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtReferenceNo)))
         ' Each print option sets the value box together with its label, so the two always change

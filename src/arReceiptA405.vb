@@ -50,9 +50,9 @@ Partial Public Class arReceiptA405
         ' The comparison is strict, so a counter equal to _pageCount still takes the Else branch;
         ' only counts past it reach the first branch.
         If _pageNumber > _pageCount Then
-            Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(201032) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(201032) <> 0)
         Else
-            Support.InstanceHolder015.SetVisible(e, Support.ResourceReader.ReadInt32(201036) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(201036) <> 0)
         End If
     End Sub
 
@@ -74,21 +74,21 @@ Partial Public Class arReceiptA405
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201056)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201060)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201064)))
-        Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201068)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201068)))
         Support.ContextMenu.Invoke(c, Support.ResourceReader.ReadInt32(201072))
         ' Only paper options 0, 1 and 2 set the paper size; any other value leaves the page
         ' settings as the earlier steps left them.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Current.PaperOption)
             Case 0
-                Support.Holder1142.Invoke(c, Support.ResourceReader.ReadInt32(201076))
+                Support.PaperKindSetter.Invoke(c, Support.ResourceReader.ReadInt32(201076))
             Case 1
-                Support.Holder1142.Invoke(c, Support.ResourceReader.ReadInt32(201080))
+                Support.PaperKindSetter.Invoke(c, Support.ResourceReader.ReadInt32(201080))
             Case 2
-                Support.Holder1142.Invoke(c, Support.ResourceReader.ReadInt32(201084))
+                Support.PaperKindSetter.Invoke(c, Support.ResourceReader.ReadInt32(201084))
                 ' Option 2 also sets two further page values, each passed through
                 ' InstanceHolder108.Apply like the margins above.
                 Support.ZephyrHolder.Invoke(c, Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201088)))
-                Support.Holder098.Invoke(c, Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201092)))
+                Support.PaperWidthSetter.Invoke(c, Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201092)))
         End Select
         c = Support.PageSettingsHolder.PageSettings
         ' Every field is blanked at report start so no text carries over from an earlier run of
@@ -126,6 +126,6 @@ Partial Public Class arReceiptA405
         ' instead.
         Support.ProtectedSelfHolder040.Invoke(ReceiptNoteBox, Support.StringTable2.GetString(232))
         ' The header is filled from the current document's ReceiptText after the clearing above.
-        Support.TextSetter.Invoke(ReceiptHeaderBox, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.ReceiptText)))
+        Support.TextSetter.Invoke(ReceiptHeaderBox, Support.SpaceTrimmer.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.ReceiptText)))
     End Sub
 End Class

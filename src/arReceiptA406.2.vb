@@ -58,9 +58,9 @@ Partial Public Class arReceiptA406
         If _invoiceId > _recordCount Then
             ' Each branch passes the fetch arguments on with a flag built from a stored integer,
             ' where any nonzero value means True. The two branches read different entries.
-            Support.InstanceHolder015.SetVisible(b, Support.ResourceReader.ReadInt32(204472) <> 0)
+            Support.FetchEofSetter.Invoke(b, Support.ResourceReader.ReadInt32(204472) <> 0)
         Else
-            Support.InstanceHolder015.SetVisible(b, Support.ResourceReader.ReadInt32(204476) <> 0)
+            Support.FetchEofSetter.Invoke(b, Support.ResourceReader.ReadInt32(204476) <> 0)
         End If
     End Sub 'HandleDetailFetch
     ''' <summary>

@@ -96,9 +96,9 @@ Partial Public Class arReceiptA406
         End If
         ' _cacheLimit decides which demo text goes into the first demo field. If neither
         ' condition holds, the field keeps its text.
-        If _cacheLimit = ResourceReader.ReadInt32(204716) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText1.Text) = "") = (ResourceReader.ReadInt32(204728) <> 0)) Then
+        If _cacheLimit = ResourceReader.ReadInt32(204716) And ((SpaceTrimmer.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText1.Text) = "") = (ResourceReader.ReadInt32(204728) <> 0)) Then
             Me.txtVATDemo1.Text = ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText1.Text
-        ElseIf ((_cacheLimit = ResourceReader.ReadInt32(204732)) = (ResourceReader.ReadInt32(204736) <> 0)) And ((SlotHolder070.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText2.Text) = "") = (ResourceReader.ReadInt32(204748) <> 0)) Then
+        ElseIf ((_cacheLimit = ResourceReader.ReadInt32(204732)) = (ResourceReader.ReadInt32(204736) <> 0)) And ((SpaceTrimmer.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText2.Text) = "") = (ResourceReader.ReadInt32(204748) <> 0)) Then
             Me.txtVATDemo1.Text = ReportContext.ActiveDocument.frmInvoiceDetail.txtDemoText2.Text
         End If
         ' The same path, the data folder text plus the product logo file, is tested here and
@@ -107,7 +107,7 @@ Partial Public Class arReceiptA406
             If BoolConverter.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.chkShowLogo) Then
                 Me.picLogo.Image = SelfHolder013.Execute(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(204752) <> 0)
-                AssetHolder2.Invoke(Me.picLogo)
+                PictureZoomSetter.Invoke(Me.picLogo)
             Else
                 ' When the product logo is not shown, a fixed image file in the same folder is
                 ' tried first. The built-in LogoImage is the fallback.
@@ -228,7 +228,7 @@ Partial Public Class arReceiptA406
         Me.txtBuyerAccount.Text = "" & frm.txtAccountNo.Text
         ' The due date goes through several conversions before it is formatted. The delivery
         ' date is formatted directly. Each uses a date format read from resources.
-        Me.txtDueDate.Text = "" & InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDueDate)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
+        Me.txtDueDate.Text = "" & InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDueDate)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
         Me.txtDeliveryDate.Text = "" & InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(205224), DateFormat))
         Me.txtRemark.Text = "" & frm.txtRemark.Text
         ' The barcode's visibility follows the barcode check box on the form.

@@ -50,9 +50,9 @@ Partial Public Class arReceiptA408
         ' stored flag goes to the fetch arguments, so _sessionId bounds how many detail records
         ' are taken.
         If _pageIndex > _sessionId Then
-            Support.InstanceHolder015.SetVisible(e, CBool(Support.ResourceReader.ReadInt32(211288)))
+            Support.FetchEofSetter.Invoke(e, CBool(Support.ResourceReader.ReadInt32(211288)))
         Else
-            Support.InstanceHolder015.SetVisible(e, CBool(Support.ResourceReader.ReadInt32(211292)))
+            Support.FetchEofSetter.Invoke(e, CBool(Support.ResourceReader.ReadInt32(211292)))
         End If
     End Sub
 
@@ -71,22 +71,22 @@ Partial Public Class arReceiptA408
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211312)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211316)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211320)))
-        Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211324)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211324)))
         ' Orientation is set before the paper kind so that each run starts from the same layout.
         Support.ContextMenu.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211328), PageOrientation))
         ' The company paper setting picks the paper kind; any value other than 0, 1 or 2 leaves
         ' the paper kind as the page settings already had it.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.CompInfo.Paper)
             Case 0
-                Support.Holder1142.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211332), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211332), System.Drawing.Printing.PaperKind))
             Case 1
-                Support.Holder1142.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211336), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211336), System.Drawing.Printing.PaperKind))
             Case 2
                 ' Only this paper choice also sets two further page dimensions after the paper
                 ' kind.
-                Support.Holder1142.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211340), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211340), System.Drawing.Printing.PaperKind))
                 Support.ZephyrHolder.Invoke(pstSetting, Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211344)))
-                Support.Holder098.Invoke(pstSetting, Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211348)))
+                Support.PaperWidthSetter.Invoke(pstSetting, Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211348)))
         End Select
         pstSetting = Support.PageSettingsHolder.PageSettings
         ' Every data field is blanked at report start so that no text from a previous run of this
@@ -125,7 +125,7 @@ Partial Public Class arReceiptA408
         Support.ProtectedSelfHolder040.Invoke(ItemTotalBox, Support.StringTable2.GetString(232))
         ' The footer takes the company receipt note after two transformations, so changing the
         ' note in settings changes every receipt.
-        Support.TextSetter.Invoke(FooterNoteLabel, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CompInfo.ReceiptNote)))
+        Support.TextSetter.Invoke(FooterNoteLabel, Support.SpaceTrimmer.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.CompInfo.ReceiptNote)))
     End Sub
 
 #End Region

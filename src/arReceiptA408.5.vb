@@ -81,11 +81,11 @@ Partial Public Class arReceiptA408
         ' The customer name takes priority; the account name is tried only when this whole
         ' test fails. And evaluates both operands, so every call in this test runs even when
         ' the first comparison is already false.
-        condition = (_lookupKey = ResourceReader.ReadInt32(211516)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerName)), "", ResourceReader.ReadInt32(211520) <> 0) = ResourceReader.ReadInt32(211524), 1, 0) = ResourceReader.ReadInt32(211528))
+        condition = (_lookupKey = ResourceReader.ReadInt32(211516)) And (If(SlotHolder106.Run(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerName)), "", ResourceReader.ReadInt32(211520) <> 0) = ResourceReader.ReadInt32(211524), 1, 0) = ResourceReader.ReadInt32(211528))
         If condition Then
             TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerName))
         Else
-            condition = (If(_lookupKey = ResourceReader.ReadInt32(211532), 1, 0) = ResourceReader.ReadInt32(211536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtAccountName)), "", ResourceReader.ReadInt32(211540) <> 0) = ResourceReader.ReadInt32(211544), 1, 0) = ResourceReader.ReadInt32(211548))
+            condition = (If(_lookupKey = ResourceReader.ReadInt32(211532), 1, 0) = ResourceReader.ReadInt32(211536)) And (If(SlotHolder106.Run(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtAccountName)), "", ResourceReader.ReadInt32(211540) <> 0) = ResourceReader.ReadInt32(211544), 1, 0) = ResourceReader.ReadInt32(211548))
             If condition Then TextSetter.Invoke(txtCustomer, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtAccountName))
         End If
 
@@ -101,7 +101,7 @@ Partial Public Class arReceiptA408
             If condition2 Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(211552) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 condition2 = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If condition2 Then
@@ -289,10 +289,10 @@ Partial Public Class arReceiptA408
         If condition2 Then ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm.txtAddress))
         ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Run("", Holder045.Invoke(detailForm.txtTaxId)))
         ProtectedSelfHolder040.Invoke(txtClientRegistration, DayHolder.Run("", Holder045.Invoke(detailForm.txtRegistration)))
-        ' The due date passes through GuaranteeHolder, SelfHolder042 and InstanceHolder070
+        ' The due date passes through GuaranteeHolder, SelfHolder042 and ValueToDateConverter
         ' before formatting, while the delivery date is formatted straight from its picker.
         ' Each format is a stored number cast to DateFormat.
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder070.Run(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(detailForm.dtpDueDate)))), CType(ResourceReader.ReadInt32(212020), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Run("", InstanceHolder093.Run(ValueToDateConverter.Invoke(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(detailForm.dtpDueDate)))), CType(ResourceReader.ReadInt32(212020), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(detailForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(212024), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Run("", Holder045.Invoke(detailForm.txtNotes)))
 

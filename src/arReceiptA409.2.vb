@@ -13,9 +13,9 @@ Partial Public Class arReceiptA409
     Private Sub FetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles MyBase.FetchData
         _currentPage += ResourceReader.ReadInt32(215288)
         If _currentPage > _instanceKey Then
-            InstanceHolder015.SetVisible(e, ResourceReader.ReadInt32(215292) <> 0)
+            FetchEofSetter.Invoke(e, ResourceReader.ReadInt32(215292) <> 0)
         Else
-            InstanceHolder015.SetVisible(e, ResourceReader.ReadInt32(215296) <> 0)
+            FetchEofSetter.Invoke(e, ResourceReader.ReadInt32(215296) <> 0)
         End If
     End Sub
 
@@ -34,7 +34,7 @@ Partial Public Class arReceiptA409
         FlightHolder.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215316)))
         CreditNotes.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215320)))
         CassiaHolder.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215324)))
-        ProtectedSelfHolder019.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215328)))
+        BottomMarginSetter.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215328)))
         ' CType to an enum does not check the value, so an integer outside PageOrientation is
         ' passed on unchanged.
         Support.ContextMenu.Invoke(ps, CType(ResourceReader.ReadInt32(215332), DataDynamics.ActiveReports.Document.PageOrientation))
@@ -43,13 +43,13 @@ Partial Public Class arReceiptA409
         ' option 2 also sets the two extra page values.
         Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.Current.PaperOption)
             Case 0
-                Holder1142.Invoke(ps, CType(ResourceReader.ReadInt32(215336), PaperKind))
+                PaperKindSetter.Invoke(ps, CType(ResourceReader.ReadInt32(215336), PaperKind))
             Case 1
-                Holder1142.Invoke(ps, CType(ResourceReader.ReadInt32(215340), PaperKind))
+                PaperKindSetter.Invoke(ps, CType(ResourceReader.ReadInt32(215340), PaperKind))
             Case 2
-                Holder1142.Invoke(ps, CType(ResourceReader.ReadInt32(215344), PaperKind))
+                PaperKindSetter.Invoke(ps, CType(ResourceReader.ReadInt32(215344), PaperKind))
                 ZephyrHolder.Invoke(ps, InstanceHolder108.Scale(ResourceReader.ReadSingle(215348)))
-                Holder098.Invoke(ps, InstanceHolder108.Scale(ResourceReader.ReadSingle(215352)))
+                PaperWidthSetter.Invoke(ps, InstanceHolder108.Scale(ResourceReader.ReadSingle(215352)))
         End Select
 
         ps = PageSettingsHolder.PageSettings
@@ -90,6 +90,6 @@ Partial Public Class arReceiptA409
         ProtectedSelfHolder040.Invoke(TextBox32, "")
         ProtectedSelfHolder040.Invoke(TextBox33, "")
         ProtectedSelfHolder040.Invoke(TextBoxCaption, StringTable2.GetString(232))
-        TextSetter.Invoke(TextBoxValue, SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Current.CaptionValue)))
+        TextSetter.Invoke(TextBoxValue, SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.Current.CaptionValue)))
     End Sub
 End Class

@@ -86,7 +86,7 @@ Partial Public Class arReceiptA409
                         Support.SlotHolder053.Invoke(shpMethod4, Support.ConstantTable.ReadInt32(215472) <> 0)
                         ' Cases 2 to 4 also copy the bank and account and set the visibility of
                         ' their labels. Cases 0 and 1 leave those fields untouched.
-                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm.cboBank))
+                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.LateBoundTextReader.Invoke(oForm.cboBank))
                         Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccount))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215476) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215480) <> 0)
@@ -95,7 +95,7 @@ Partial Public Class arReceiptA409
                         Support.SlotHolder053.Invoke(shpMethod2, Support.ConstantTable.ReadInt32(215488) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod3, Support.ConstantTable.ReadInt32(215492) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod4, Support.ConstantTable.ReadInt32(215496) <> 0)
-                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm.cboBank))
+                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.LateBoundTextReader.Invoke(oForm.cboBank))
                         Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccount))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215500) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215504) <> 0)
@@ -104,7 +104,7 @@ Partial Public Class arReceiptA409
                         Support.SlotHolder053.Invoke(shpMethod2, Support.ConstantTable.ReadInt32(215512) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod3, Support.ConstantTable.ReadInt32(215516) <> 0)
                         Support.SlotHolder053.Invoke(shpMethod4, Support.ConstantTable.ReadInt32(215520) <> 0)
-                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.Holder116.Invoke(oForm.cboBank))
+                        Support.ProtectedSelfHolder040.Invoke(txtBank, Support.LateBoundTextReader.Invoke(oForm.cboBank))
                         Support.ProtectedSelfHolder040.Invoke(txtAccount, Support.Holder045.Invoke(oForm.txtAccount))
                         Support.Holder009.Invoke(lblBank, Support.ConstantTable.ReadInt32(215524) <> 0)
                         Support.Holder009.Invoke(lblAccount, Support.ConstantTable.ReadInt32(215528) <> 0)

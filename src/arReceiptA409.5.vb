@@ -87,7 +87,7 @@ Partial Public Class arReceiptA409
                 If logoImage Is Nothing Then logoImage = Image.FromFile(DatabaseModule.MessageText & RecordStore.Product.LogoFile)
                 PictureLogo.Image = logoImage
                 PictureLogo.Visible = ResourceReader.ReadInt32(215644) <> 0
-                AssetHolder2.Invoke(PictureLogo)
+                PictureZoomSetter.Invoke(PictureLogo)
             Else
                 If File.Exists(DatabaseModule.MessageText & StringTable2.GetString(295691)) Then
                     If defaultLogoImage Is Nothing Then defaultLogoImage = Image.FromFile(DatabaseModule.MessageText & StringTable2.GetString(295691))

@@ -20,9 +20,9 @@ Partial Public Class arReceiptA410
     Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _currentRow = _currentRow + Support.ResourceReader.ReadInt32(219536)
         If _currentRow > _layoutId Then
-            Support.InstanceHolder015.SetVisible(eArgs, Support.ResourceReader.ReadInt32(219540) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(219540) <> 0)
         Else
-            Support.InstanceHolder015.SetVisible(eArgs, Support.ResourceReader.ReadInt32(219544) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(219544) <> 0)
         End If
 
     End Sub
@@ -43,20 +43,20 @@ Partial Public Class arReceiptA410
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219564)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219568)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219572)))
-        Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219576)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219576)))
         Support.ContextMenu.Invoke(x, CType(Support.ResourceReader.ReadInt32(219580), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only the three listed setting values change the paper kind. Any other value keeps the
         ' current paper kind. Only case 2 also sets two sizes, which go through ToReportUnits like
         ' the margins.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Settings.ReceiptPageSize)
             Case 0
-                Support.Holder1142.Invoke(x, CType(Support.ResourceReader.ReadInt32(219584), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(x, CType(Support.ResourceReader.ReadInt32(219584), System.Drawing.Printing.PaperKind))
             Case 1
-                Support.Holder1142.Invoke(x, CType(Support.ResourceReader.ReadInt32(219588), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(x, CType(Support.ResourceReader.ReadInt32(219588), System.Drawing.Printing.PaperKind))
             Case 2
-                Support.Holder1142.Invoke(x, CType(Support.ResourceReader.ReadInt32(219592), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(x, CType(Support.ResourceReader.ReadInt32(219592), System.Drawing.Printing.PaperKind))
                 Support.ZephyrHolder.Invoke(x, Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219596)))
-                Support.Holder098.Invoke(x, Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219600)))
+                Support.PaperWidthSetter.Invoke(x, Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219600)))
         End Select
         x = Support.PageSettingsHolder.PageSettings
 
@@ -97,6 +97,6 @@ Partial Public Class arReceiptA410
         ' FieldBox32 gets fixed text from the string table instead of being emptied.
         Support.ProtectedSelfHolder040.Invoke(Me.FieldBox32, Support.StringTable2.GetString(232))
         ' FieldBox33 shows text derived from the document's DisplayValue setting.
-        Support.TextSetter.Invoke(Me.FieldBox33, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Settings.DisplayValue)))
+        Support.TextSetter.Invoke(Me.FieldBox33, Support.SpaceTrimmer.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Settings.DisplayValue)))
     End Sub
 End Class

@@ -78,11 +78,11 @@ Partial Public Class arReceiptA410
 
         ' The primary bank code is used only for the matching record index. The alternate code is
         ' tried only when this test fails, and if both fail LblCodeBanque keeps its earlier text.
-        condition = (_recordIndex = ResourceReader.ReadInt32(219856)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCode)), "", ResourceReader.ReadInt32(219860) <> 0) = ResourceReader.ReadInt32(219864), 1, 0) = ResourceReader.ReadInt32(219868))
+        condition = (_recordIndex = ResourceReader.ReadInt32(219856)) And (If(SlotHolder106.Invoke(SpaceTrimmer.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCode)), "", ResourceReader.ReadInt32(219860) <> 0) = ResourceReader.ReadInt32(219864), 1, 0) = ResourceReader.ReadInt32(219868))
         If condition Then
             TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCode))
         Else
-            condition = (If(_recordIndex = ResourceReader.ReadInt32(219872), 1, 0) = ResourceReader.ReadInt32(219876)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCodeAlt)), "", ResourceReader.ReadInt32(219880) <> 0) = ResourceReader.ReadInt32(219884), 1, 0) = ResourceReader.ReadInt32(219888))
+            condition = (If(_recordIndex = ResourceReader.ReadInt32(219872), 1, 0) = ResourceReader.ReadInt32(219876)) And (If(SlotHolder106.Invoke(SpaceTrimmer.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCodeAlt)), "", ResourceReader.ReadInt32(219880) <> 0) = ResourceReader.ReadInt32(219884), 1, 0) = ResourceReader.ReadInt32(219888))
             If condition Then TextSetter.Apply(LblCodeBanque, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtBankCodeAlt))
         End If
 
@@ -95,7 +95,7 @@ Partial Public Class arReceiptA410
             If flag Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(219892) <> 0)
-                AssetHolder2.Apply(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' With the configured logo hidden, the same fallback as the outer branch applies:
                 ' the second logo name first, then LogoImageHolder.LogoImage.
@@ -288,7 +288,7 @@ Partial Public Class arReceiptA410
         ProtectedSelfHolder040.Apply(txtAmountInWords, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTotalInWords)))
         ' The issue date passes through extra conversions before formatting, while the due date is
         ' formatted directly. Each uses its own DateFormat value.
-        ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDate)))), CType(ResourceReader.ReadInt32(220360), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDate)))), CType(ResourceReader.ReadInt32(220360), DateFormat))))
         ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate), CType(ResourceReader.ReadInt32(220364), DateFormat))))
         ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtNotes)))
 

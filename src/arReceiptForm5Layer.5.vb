@@ -21,7 +21,7 @@ Partial Public Class arReceiptForm5Layer
             If condition Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(221464) <> 0)
-                AssetHolder2.Apply(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
                 ' Each logo branch sets the position and size of the company name and address
                 ' from its own resource values. Keep the three branches in step when moving
                 ' these fields.
@@ -230,7 +230,7 @@ Partial Public Class arReceiptForm5Layer
         ' Both dates are formatted with a Microsoft.VisualBasic DateFormat read from
         ' resources. The invoice date passes through extra conversions before formatting, and
         ' the due date does not, so a change to one does not carry over to the other.
-        ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(221952), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(221952), DateFormat))))
         ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpDueDate), CType(ResourceReader.ReadInt32(221956), DateFormat))))
 
         ' The display flag for each date comes from its checkbox on the invoice detail screen.

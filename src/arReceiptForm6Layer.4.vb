@@ -41,7 +41,7 @@ Partial Public Class arReceiptForm6Layer
 			If blnResult Then
 				InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
 				Holder009.Apply(picLogo, ResourceReader.ReadInt32(222968) <> 0)
-				AssetHolder2.Apply(picLogo)
+				PictureZoomSetter.Invoke(picLogo)
 				InstanceHolder126.Apply(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222972)))
 				OptionHolder.Apply(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222976)))
 				InstanceHolder126.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222980)))
@@ -67,7 +67,7 @@ Partial Public Class arReceiptForm6Layer
 				InstanceHolder126.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223012)))
 				OptionHolder.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223016)))
 				InstanceHolder126.Apply(txtCaption, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223020)))
-				InstanceHolder126.Apply(txtCaptionValue, CreditNoteHolder.Apply(txtCaption) + InstanceHolder079.Apply(txtCaption))
+				InstanceHolder126.Apply(txtCaptionValue, CreditNoteHolder.Apply(txtCaption) + ReportControlWidthReader.Invoke(txtCaption))
 			End If
 		Else
 			' With no usable LogoFile, the same string-table file is tried first, and
@@ -87,7 +87,7 @@ Partial Public Class arReceiptForm6Layer
 			InstanceHolder126.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223040)))
 			OptionHolder.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223044)))
 			InstanceHolder126.Apply(txtCaption, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223048)))
-			InstanceHolder126.Apply(txtCaptionValue, CreditNoteHolder.Apply(txtCaption) + InstanceHolder079.Apply(txtCaption))
+			InstanceHolder126.Apply(txtCaptionValue, CreditNoteHolder.Apply(txtCaption) + ReportControlWidthReader.Invoke(txtCaption))
 		End If
 
 		' Tagline is tested against an empty string. The result decides whether the heading is
@@ -232,7 +232,7 @@ Partial Public Class arReceiptForm6Layer
 		ProtectedSelfHolder040.Apply(txtWords, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtWords)))
 		' The entry date passes through several conversions before formatting, while the cheque
 		' date is formatted directly. The two can therefore differ in form for the same day.
-		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(frmInvoice.dtpDate)))), ResourceReader.ReadInt32(223460))))
+		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(frmInvoice.dtpDate)))), ResourceReader.ReadInt32(223460))))
 		ProtectedSelfHolder040.Apply(txtChequeDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(frmInvoice._datePaidPicker), ResourceReader.ReadInt32(223464))))
 
 		' chkShowDate picks which of two stored flags is passed to Holder009 for txtDate.

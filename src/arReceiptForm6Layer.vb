@@ -51,9 +51,9 @@ Partial Public Class arReceiptForm6Layer
         ' follows however many rows it holds at that moment. The test is strictly greater-than, so a
         ' fetch whose count equals the limit still takes the second branch.
         If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.InvoiceDetail._dataGridView) Then
-            InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222788)))
+            FetchEofSetter.Invoke(eArgs, CBool(ResourceReader.ReadInt32(222788)))
         Else
-            InstanceHolder015.SetVisible(eArgs, CBool(ResourceReader.ReadInt32(222792)))
+            FetchEofSetter.Invoke(eArgs, CBool(ResourceReader.ReadInt32(222792)))
         End If
     End Sub
 
@@ -77,7 +77,7 @@ Partial Public Class arReceiptForm6Layer
         ' HeightAdjustment of zero only the base value remains. CSng narrows the Double quotient
         ' to Single.
         CassiaHolder.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222820)) + InstanceHolder108.ConvertUnits(CSng(AppFlags.HeightAdjustment / ResourceReader.ReadDouble(222824))))
-        ProtectedSelfHolder019.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222832)))
+        BottomMarginSetter.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222832)))
         Support.ContextMenu.Invoke(settings, CType(ResourceReader.ReadInt32(222836), PageOrientation))
         ' Only one bin value triggers the paper change. Every other bin keeps the margins and
         ' orientation set above.
@@ -85,9 +85,9 @@ Partial Public Class arReceiptForm6Layer
         If printerBin = ResourceReader.ReadInt32(222840) Then
             ' The two size values are written after the paper kind for this bin, so they are the
             ' last ones applied.
-            Holder1142.Invoke(settings, CType(ResourceReader.ReadInt32(222844), System.Drawing.Printing.PaperKind))
+            PaperKindSetter.Invoke(settings, CType(ResourceReader.ReadInt32(222844), System.Drawing.Printing.PaperKind))
             ZephyrHolder.Invoke(settings, InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222848)))
-            Holder098.Invoke(settings, InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222852)))
+            PaperWidthSetter.Invoke(settings, InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222852)))
         End If
         ' These blanks run on every call, so fields start empty before data binds rather than
         ' showing text left in the layout.

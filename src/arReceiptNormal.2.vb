@@ -48,7 +48,7 @@ Partial Public Class arReceiptNormal
             If condition Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(225460) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 condition = SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If condition Then
@@ -91,11 +91,11 @@ Partial Public Class arReceiptNormal
                 ' _alternationFlag, together with a test on each box, decides between
                 ' txtCustomerInfo1 and txtCustomerInfo2. When neither condition holds,
                 ' txtCustomerInfo keeps its earlier text.
-                condition = _alternationFlag = ResourceReader.ReadInt32(225516) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo1)), "", ResourceReader.ReadInt32(225520) <> 0) = ResourceReader.ReadInt32(225524), 1, 0) = ResourceReader.ReadInt32(225528)
+                condition = _alternationFlag = ResourceReader.ReadInt32(225516) And If(SlotHolder106.Run(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo1)), "", ResourceReader.ReadInt32(225520) <> 0) = ResourceReader.ReadInt32(225524), 1, 0) = ResourceReader.ReadInt32(225528)
                 If condition Then
                     TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo1))
                 Else
-                    condition = If(_alternationFlag = ResourceReader.ReadInt32(225532), 1, 0) = ResourceReader.ReadInt32(225536) And If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo2)), "", ResourceReader.ReadInt32(225540) <> 0) = ResourceReader.ReadInt32(225544), 1, 0) = ResourceReader.ReadInt32(225548)
+                    condition = If(_alternationFlag = ResourceReader.ReadInt32(225532), 1, 0) = ResourceReader.ReadInt32(225536) And If(SlotHolder106.Run(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo2)), "", ResourceReader.ReadInt32(225540) <> 0) = ResourceReader.ReadInt32(225544), 1, 0) = ResourceReader.ReadInt32(225548)
                     If condition Then TextSetter.Invoke(txtCustomerInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtCustomerInfo2))
                 End If
             Case 1, 3

@@ -45,7 +45,7 @@ Partial Public Class arReceiptNormal1
             If test Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoPath)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(228072) <> 0)
-                AssetHolder2.Apply(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 test = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If test Then
@@ -87,11 +87,11 @@ Partial Public Class arReceiptNormal1
                 ' _instanceCounter decides between the original text and the copy text. Each is
                 ' used only when its own form field passes the SlotHolder106 test. If neither
                 ' passes, txtCopyLabel keeps its previous text.
-                test = (_instanceCounter = ResourceReader.ReadInt32(228128)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtOriginalText)), "", ResourceReader.ReadInt32(228132) <> 0) = ResourceReader.ReadInt32(228136), 1, 0) = ResourceReader.ReadInt32(228140))
+                test = (_instanceCounter = ResourceReader.ReadInt32(228128)) And (If(SlotHolder106.Invoke(SpaceTrimmer.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtOriginalText)), "", ResourceReader.ReadInt32(228132) <> 0) = ResourceReader.ReadInt32(228136), 1, 0) = ResourceReader.ReadInt32(228140))
                 If test Then
                     TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtOriginalText))
                 Else
-                    test = (If(_instanceCounter = ResourceReader.ReadInt32(228144), 1, 0) = ResourceReader.ReadInt32(228148)) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCopyText)), "", ResourceReader.ReadInt32(228152) <> 0) = ResourceReader.ReadInt32(228156), 1, 0) = ResourceReader.ReadInt32(228160))
+                    test = (If(_instanceCounter = ResourceReader.ReadInt32(228144), 1, 0) = ResourceReader.ReadInt32(228148)) And (If(SlotHolder106.Invoke(SpaceTrimmer.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCopyText)), "", ResourceReader.ReadInt32(228152) <> 0) = ResourceReader.ReadInt32(228156), 1, 0) = ResourceReader.ReadInt32(228160))
                     If test Then TextSetter.Apply(txtCopyLabel, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetailForm.txtCopyText))
                 End If
             Case 1, 3

@@ -36,27 +36,27 @@ Partial Public Class arReceiptNormal3
 		Support.FlightHolder.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233608)))
 		Support.CreditNotes.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233612)))
 		Support.CassiaHolder.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233616)))
-		Support.ProtectedSelfHolder019.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233620)))
+		Support.BottomMarginSetter.Invoke(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233620)))
 		Support.ContextMenu.SetOrientation(c, CType(Support.ConstantTable.ReadInt32(233624), DataDynamics.ActiveReports.Document.PageOrientation))
 		' PaperType values other than 0 to 3 leave the paper kind unchanged and keep only the
 		' margins and orientation set above.
 		Select Case Support.ReceiptHolder.ToInt32(Support.ReportContext.ActiveDocument.Settings.PaperType)
 			Case 0
-				Support.Holder1142.SetPaperKind(c, CType(Support.ConstantTable.ReadInt32(233628), System.Drawing.Printing.PaperKind))
+				Support.PaperKindSetter.Invoke(c, CType(Support.ConstantTable.ReadInt32(233628), System.Drawing.Printing.PaperKind))
 			Case 1
-				Support.Holder1142.SetPaperKind(c, CType(Support.ConstantTable.ReadInt32(233632), System.Drawing.Printing.PaperKind))
+				Support.PaperKindSetter.Invoke(c, CType(Support.ConstantTable.ReadInt32(233632), System.Drawing.Printing.PaperKind))
 			Case 2
-				Support.Holder1142.SetPaperKind(c, CType(Support.ConstantTable.ReadInt32(233636), System.Drawing.Printing.PaperKind))
+				Support.PaperKindSetter.Invoke(c, CType(Support.ConstantTable.ReadInt32(233636), System.Drawing.Printing.PaperKind))
 				' Only cases 2 and 3 apply these two extra sizes, on top of their paper kind.
 				Support.ZephyrHolder.Apply(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233640)))
-				Support.Holder098.Apply(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233644)))
+				Support.PaperWidthSetter.Invoke(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233644)))
 			Case 3
 				' This replaces the orientation set before the Select, so that earlier call must
 				' stay ahead of it.
 				Support.ContextMenu.SetOrientation(c, CType(Support.ConstantTable.ReadInt32(233648), DataDynamics.ActiveReports.Document.PageOrientation))
-				Support.Holder1142.SetPaperKind(Support.VervainHolder.GetPageSettings(Me), CType(Support.ConstantTable.ReadInt32(233652), System.Drawing.Printing.PaperKind))
+				Support.PaperKindSetter.Invoke(Support.VervainHolder.GetPageSettings(Me), CType(Support.ConstantTable.ReadInt32(233652), System.Drawing.Printing.PaperKind))
 				Support.ZephyrHolder.Apply(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233656)))
-				Support.Holder098.Apply(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233660)))
+				Support.PaperWidthSetter.Invoke(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233660)))
 		End Select
 		c = Support.PageSettingsHolder.PageSettings
 		' The net total and the numbered fields are emptied at report start, so any the data does
@@ -83,6 +83,6 @@ Partial Public Class arReceiptNormal3
 		Support.ProtectedSelfHolder040.SetText(TxtField19, "")
 		' The footer note comes from the active document's settings and is converted to text
 		' before it is set.
-		Support.TextSetter.SetText(TxtFooterNote, Support.SlotHolder070.ToText(Support.Holder045.GetValue(Support.ReportContext.ActiveDocument.Settings.FooterNote)))
+		Support.TextSetter.SetText(TxtFooterNote, Support.SpaceTrimmer.Invoke(Support.Holder045.GetValue(Support.ReportContext.ActiveDocument.Settings.FooterNote)))
 	End Sub
 End Class

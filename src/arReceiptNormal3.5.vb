@@ -42,7 +42,7 @@ Partial Public Class arReceiptNormal3
             If condition Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(233760) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' When the product logo is not shown, a second file name from StringTable2 is
                 ' tried, with LogoImageHolder.LogoImage as the last fallback.
@@ -91,11 +91,11 @@ Partial Public Class arReceiptNormal3
                 ' VB's And does not short-circuit, so both sides are evaluated every time,
                 ' including the SlotHolder106 call on the label text. The note at 80 is tried
                 ' only when this check fails, so the label wins when both could apply.
-                condition = _instanceCount = ResourceReader.ReadInt32(233816) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentLabel)), "", ResourceReader.ReadInt32(233820) <> 0) = ResourceReader.ReadInt32(233824), 1, 0) = ResourceReader.ReadInt32(233828)
+                condition = _instanceCount = ResourceReader.ReadInt32(233816) And If(SlotHolder106.Execute(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentLabel)), "", ResourceReader.ReadInt32(233820) <> 0) = ResourceReader.ReadInt32(233824), 1, 0) = ResourceReader.ReadInt32(233828)
                 If condition Then
                     TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentLabel))
                 Else
-                    condition = If(_instanceCount = ResourceReader.ReadInt32(233832), 1, 0) = ResourceReader.ReadInt32(233836) And If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentNote)), "", ResourceReader.ReadInt32(233840) <> 0) = ResourceReader.ReadInt32(233844), 1, 0) = ResourceReader.ReadInt32(233848)
+                    condition = If(_instanceCount = ResourceReader.ReadInt32(233832), 1, 0) = ResourceReader.ReadInt32(233836) And If(SlotHolder106.Execute(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentNote)), "", ResourceReader.ReadInt32(233840) <> 0) = ResourceReader.ReadInt32(233844), 1, 0) = ResourceReader.ReadInt32(233848)
                     If condition Then TextSetter.Invoke(txtPaymentInfo, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtPaymentNote))
                 End If
             Case 1, 3

@@ -102,7 +102,7 @@ Partial Public Class arReceiptTax5x9
                 ' tested just above. Keep the two in step if the logo location changes.
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Product.LogoFileName)))
                 Holder009.Invoke(picLogo, ConstantTable.ReadInt32(237300) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 blnCheck = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If blnCheck Then
@@ -301,20 +301,20 @@ Partial Public Class arReceiptTax5x9
         ' prefixed cheque number and bank name, so the block above must run first.
         blnCheck = SlotHolder078.Apply(PloverHolder.Invoke(frm._grandTotalTextBox), CObj(ConstantTable.ReadInt32(237776)), ConstantTable.ReadInt32(237780) <> 0)
         If blnCheck Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Apply(Holder045.Invoke(frm._remarkTextBox), strChequeNo, strBankName))
-        ' The receipt date goes through GuaranteeHolder, SelfHolder042 and InstanceHolder070
+        ' The receipt date goes through GuaranteeHolder, SelfHolder042 and ValueToDateConverter
         ' before it is formatted. The cheque date below is formatted directly from the picker.
         ' Each uses its own DateFormat entry.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(frm.dtpReceiptDate)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(frm.dtpReceiptDate)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(frm._datePaidPicker), CType(ConstantTable.ReadInt32(237788), DateFormat))))
 
         ' When this test fails, txtRemarks is not assigned in this method.
         blnCheck = If(SlotHolder106.Apply(Holder045.Invoke(frm.txtRemarks), "", ConstantTable.ReadInt32(237792) <> 0) = ConstantTable.ReadInt32(237796), 1, 0) = ConstantTable.ReadInt32(237800)
         If blnCheck Then
             ' This call sets lblRemarks on the invoice form, not a control on the report.
-            ProtectedSelfHolder136.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237804) <> 0)
+            VisibleStateSetter.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237804) <> 0)
             ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(frm.txtRemarks)))
         Else
-            ProtectedSelfHolder136.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237808) <> 0)
+            VisibleStateSetter.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237808) <> 0)
         End If
 
         ' The value and its label each read their own constant. Keep the pair in step when

@@ -94,9 +94,9 @@ Partial Public Class arReceiptTaxA401
         ' The page index picks the remark: remark 1 on one page and remark 2 on the other. Visual
         ' Basic And evaluates both sides, so both remark boxes are read whatever the page index
         ' is.
-        If _pageIndex = ResourceReader.ReadInt32(244828) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark1)), "", ResourceReader.ReadInt32(244832) <> 0) = ResourceReader.ReadInt32(244836), 1, 0) = ResourceReader.ReadInt32(244840) Then
+        If _pageIndex = ResourceReader.ReadInt32(244828) And If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark1)), "", ResourceReader.ReadInt32(244832) <> 0) = ResourceReader.ReadInt32(244836), 1, 0) = ResourceReader.ReadInt32(244840) Then
             TextSetter.Invoke(txtRemark, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark1))
-        ElseIf If(_pageIndex = ResourceReader.ReadInt32(244844), 1, 0) = ResourceReader.ReadInt32(244848) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark2)), "", ResourceReader.ReadInt32(244852) <> 0) = ResourceReader.ReadInt32(244856), 1, 0) = ResourceReader.ReadInt32(244860) Then
+        ElseIf If(_pageIndex = ResourceReader.ReadInt32(244844), 1, 0) = ResourceReader.ReadInt32(244848) And If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark2)), "", ResourceReader.ReadInt32(244852) <> 0) = ResourceReader.ReadInt32(244856), 1, 0) = ResourceReader.ReadInt32(244860) Then
             TextSetter.Invoke(txtRemark, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRemark2))
         End If
 
@@ -108,7 +108,7 @@ Partial Public Class arReceiptTaxA401
             If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(244864) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 If SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
                     InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691))))
@@ -271,7 +271,7 @@ Partial Public Class arReceiptTaxA401
             ' The document date goes through extra conversions before formatting. The due date
             ' below is formatted straight from its picker. Each takes its DateFormat from a
             ' resource value.
-            ProtectedSelfHolder040.Invoke(txtDocumentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(.dtpDocumentDate)))), CType(ResourceReader.ReadInt32(245332), DateFormat))))
+            ProtectedSelfHolder040.Invoke(txtDocumentDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(.dtpDocumentDate)))), CType(ResourceReader.ReadInt32(245332), DateFormat))))
             ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(.dtpDueDate), CType(ResourceReader.ReadInt32(245336), DateFormat))))
             ProtectedSelfHolder040.Invoke(txtDocumentNo, DayHolder.Call("", Holder045.Invoke(.txtDocumentNo)))
             ' Each field and its label are switched together so a caption never shows without its

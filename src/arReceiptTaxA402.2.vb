@@ -53,9 +53,9 @@ Partial Public Class arReceiptTaxA402
         _currentPage = _currentPage + ResourceReader.ReadInt32(247872)
         ' The comparison is strict: a count equal to _pageLimit still takes the second branch.
         If _currentPage > _pageLimit Then
-            InstanceHolder015.SetVisible(eArgs, ResourceReader.ReadInt32(247876) <> 0)
+            FetchEofSetter.Invoke(eArgs, ResourceReader.ReadInt32(247876) <> 0)
         Else
-            InstanceHolder015.SetVisible(eArgs, ResourceReader.ReadInt32(247880) <> 0)
+            FetchEofSetter.Invoke(eArgs, ResourceReader.ReadInt32(247880) <> 0)
         End If
     End Sub
 

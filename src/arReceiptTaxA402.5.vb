@@ -153,7 +153,7 @@ Partial Public Class arReceiptTaxA402
                 Holder009.Apply(lblForeignTotal, ResourceReader.ReadInt32(248124) <> 0)
                 Holder009.Apply(txtForeignTotal, ResourceReader.ReadInt32(248128) <> 0)
         End Select
-        currencyBox = SelectorHolder135.Selector
+        currencyBox = ComboBoxHolder.Selector
     End Sub
 
 End Class

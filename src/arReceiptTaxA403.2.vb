@@ -36,7 +36,7 @@ Partial Public Class arReceiptTaxA403
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252028)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252032)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252036)))
-        Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252040)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252040)))
         ' The stored integer is cast straight to PageOrientation, so it must be a defined
         ' member of that enum.
         Support.ContextMenu.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252044), DataDynamics.ActiveReports.Document.PageOrientation))
@@ -44,14 +44,14 @@ Partial Public Class arReceiptTaxA403
         ' paper kind as it was.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Current.PaperSize)
             Case 0
-                Support.Holder1142.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252048), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252048), System.Drawing.Printing.PaperKind))
             Case 1
-                Support.Holder1142.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252052), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252052), System.Drawing.Printing.PaperKind))
             Case 2
-                Support.Holder1142.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252056), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252056), System.Drawing.Printing.PaperKind))
                 ' Only the third paper choice also sets these two extra sizes.
                 Support.ZephyrHolder.Invoke(settings, Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252060)))
-                Support.Holder098.Invoke(settings, Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252064)))
+                Support.PaperWidthSetter.Invoke(settings, Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252064)))
         End Select
         settings = Support.PageSettingsHolder.PageSettings
         ' All 33 fields are emptied here, so none carries text into this run before data fills
@@ -91,7 +91,7 @@ Partial Public Class arReceiptTaxA403
         Support.ProtectedSelfHolder040.Invoke(txtField33, "")
         Support.ProtectedSelfHolder040.Invoke(lblNotice, Support.StringTable2.GetString(232))
         ' The heading comes from the current document's caption after two helper passes.
-        Support.TextSetter.Invoke(txtCaption, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.Caption)))
+        Support.TextSetter.Invoke(txtCaption, Support.SpaceTrimmer.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.Caption)))
     End Sub
 
 End Class

@@ -118,9 +118,9 @@ Partial Public Class arReceiptTaxA403
 
         ' VB's And does not short-circuit, so both sides are always evaluated. If neither the
         ' first-pass test nor the second-pass test matches, txtPrintText keeps its design text.
-        If (_printPass = ResourceReader.ReadInt32(252536)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstPrintText)), "", ResourceReader.ReadInt32(252540) <> 0) = ResourceReader.ReadInt32(252544), 1, 0) = ResourceReader.ReadInt32(252548)) Then
+        If (_printPass = ResourceReader.ReadInt32(252536)) And (If(SlotHolder106.Run(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstPrintText)), "", ResourceReader.ReadInt32(252540) <> 0) = ResourceReader.ReadInt32(252544), 1, 0) = ResourceReader.ReadInt32(252548)) Then
             TextSetter.Invoke(Me.txtPrintText, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstPrintText))
-        ElseIf (If(_printPass = ResourceReader.ReadInt32(252552), 1, 0) = ResourceReader.ReadInt32(252556)) And (If(SlotHolder106.Run(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondPrintText)), "", ResourceReader.ReadInt32(252560) <> 0) = ResourceReader.ReadInt32(252564), 1, 0) = ResourceReader.ReadInt32(252568)) Then
+        ElseIf (If(_printPass = ResourceReader.ReadInt32(252552), 1, 0) = ResourceReader.ReadInt32(252556)) And (If(SlotHolder106.Run(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondPrintText)), "", ResourceReader.ReadInt32(252560) <> 0) = ResourceReader.ReadInt32(252564), 1, 0) = ResourceReader.ReadInt32(252568)) Then
             TextSetter.Invoke(Me.txtPrintText, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondPrintText))
         End If
 
@@ -130,7 +130,7 @@ Partial Public Class arReceiptTaxA403
             If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
                 InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, RecordStore.Defaults.LogoFileName)))
                 Holder009.Invoke(Me.picLogo, ResourceReader.ReadInt32(252572) <> 0)
-                AssetHolder2.Invoke(Me.picLogo)
+                PictureZoomSetter.Invoke(Me.picLogo)
             Else
                 If SlotHolder115.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
                     InstanceHolder113.Invoke(Me.picLogo, SelfHolder013.Run(DayHolder.Run(DatabaseModule.MessageText, StringTable2.GetString(295691))))
@@ -298,7 +298,7 @@ Partial Public Class arReceiptTaxA403
             ProtectedSelfHolder040.Invoke(Me.txtTaxOfficeData, DayHolder.Run("", Holder045.Invoke(.txtTaxOffice)))
             ' The date control's value is converted through several steps before being formatted
             ' with a stored format argument. The time control is formatted directly.
-            ProtectedSelfHolder040.Invoke(Me.txtIssueDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder070.Run(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(.dtpIssueDate)))), ResourceReader.ReadInt32(253040))))
+            ProtectedSelfHolder040.Invoke(Me.txtIssueDate, DayHolder.Run("", InstanceHolder093.Run(ValueToDateConverter.Invoke(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(.dtpIssueDate)))), ResourceReader.ReadInt32(253040))))
             ProtectedSelfHolder040.Invoke(Me.txtIssueTime, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(.dtpIssueTime), ResourceReader.ReadInt32(253044))))
             ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, DayHolder.Run("", Holder045.Invoke(.txtTotalAmount)))
             ' Each checkbox switches a value control, and for date and time its label as well,

@@ -41,22 +41,22 @@ Partial Public Class arReceiptTaxA404
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256448)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256452)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256456)))
-        Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256460)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256460)))
         ' Orientation is set before the paper kind, for every page format.
         Support.ContextMenu.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256464), DataDynamics.ActiveReports.Document.PageOrientation))
 
         ' Formats other than 0, 1 and 2 fall through with no paper kind set here.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Current.PageFormat)
             Case 0
-                Support.Holder1142.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256468), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256468), System.Drawing.Printing.PaperKind))
             Case 1
-                Support.Holder1142.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256472), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256472), System.Drawing.Printing.PaperKind))
             Case 2
-                Support.Holder1142.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256476), System.Drawing.Printing.PaperKind))
+                Support.PaperKindSetter.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256476), System.Drawing.Printing.PaperKind))
                 ' Format 2 is the only case that also passes two more scaled values to the page
                 ' settings.
                 Support.ZephyrHolder.Invoke(objPageSettings, Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256480)))
-                Support.Holder098.Invoke(objPageSettings, Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256484)))
+                Support.PaperWidthSetter.Invoke(objPageSettings, Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256484)))
         End Select
 
         objPageSettings = Support.PageSettingsHolder.PageSettings
@@ -100,7 +100,7 @@ Partial Public Class arReceiptTaxA404
         Support.ProtectedSelfHolder040.Invoke(Me.CaptionLabel, Support.StringTable2.GetString(232))
         ' The value label comes from the current document's caption, passed through two helper
         ' calls.
-        Support.TextSetter.Invoke(Me.ValueLabel, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.Caption)))
+        Support.TextSetter.Invoke(Me.ValueLabel, Support.SpaceTrimmer.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.Caption)))
     End Sub
 
 End Class

@@ -108,7 +108,7 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256608) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256612) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256616) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
+                    txtBankName.Text = Support.LateBoundTextReader.Invoke(frmDetails.cboBank)
                     txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256620) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256624) <> 0
@@ -117,7 +117,7 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256632) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256636) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256640) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
+                    txtBankName.Text = Support.LateBoundTextReader.Invoke(frmDetails.cboBank)
                     txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256644) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256648) <> 0
@@ -126,7 +126,7 @@ Partial Public Class arReceiptTaxA404
                     lblPaymentCheque.Visible = Support.ResourceReader.ReadInt32(256656) <> 0
                     lblPaymentBank.Visible = Support.ResourceReader.ReadInt32(256660) <> 0
                     lblPaymentCredit.Visible = Support.ResourceReader.ReadInt32(256664) <> 0
-                    txtBankName.Text = Support.Holder116.Invoke(frmDetails.cboBank)
+                    txtBankName.Text = Support.LateBoundTextReader.Invoke(frmDetails.cboBank)
                     txtChequeNumber.Text = frmDetails.txtChequeNumber.Text
                     lblBankCaption.Visible = Support.ResourceReader.ReadInt32(256668) <> 0
                     lblChequeCaption.Visible = Support.ResourceReader.ReadInt32(256672) <> 0

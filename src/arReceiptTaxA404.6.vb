@@ -128,11 +128,11 @@ Partial Public Class arReceiptTaxA404
 
 		' The branch address wins when both tests pass because it is checked first. If neither
 		' test passes, txtCompanyAddress keeps its current text.
-		If _reportCode = ResourceReader.ReadInt32(256952) And If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBranchAddress)), "", ResourceReader.ReadInt32(256956) <> 0) = ResourceReader.ReadInt32(256960), 1, 0) = ResourceReader.ReadInt32(256964) Then
-			' The raw window text is copied here, not the value produced by SlotHolder070 that the
+		If _reportCode = ResourceReader.ReadInt32(256952) And If(SlotHolder106.Invoke(SpaceTrimmer.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBranchAddress)), "", ResourceReader.ReadInt32(256956) <> 0) = ResourceReader.ReadInt32(256960), 1, 0) = ResourceReader.ReadInt32(256964) Then
+			' The raw window text is copied here, not the value produced by SpaceTrimmer that the
 			' test used.
 			TextSetter.Apply(txtCompanyAddress, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtBranchAddress))
-		ElseIf If(_reportCode = ResourceReader.ReadInt32(256968), 1, 0) = ResourceReader.ReadInt32(256972) And If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtMainAddress)), "", ResourceReader.ReadInt32(256976) <> 0) = ResourceReader.ReadInt32(256980), 1, 0) = ResourceReader.ReadInt32(256984) Then
+		ElseIf If(_reportCode = ResourceReader.ReadInt32(256968), 1, 0) = ResourceReader.ReadInt32(256972) And If(SlotHolder106.Invoke(SpaceTrimmer.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtMainAddress)), "", ResourceReader.ReadInt32(256976) <> 0) = ResourceReader.ReadInt32(256980), 1, 0) = ResourceReader.ReadInt32(256984) Then
 			TextSetter.Apply(txtCompanyAddress, Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtMainAddress))
 		End If
 
@@ -143,9 +143,9 @@ Partial Public Class arReceiptTaxA404
 			If BoolConverter.Apply(ReportContext.ActiveDocument.InvoiceDetail.chkShowLogo) Then
 				InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
 				Holder009.Apply(picLogo, ResourceReader.ReadInt32(256988) <> 0)
-				' In this path only, AssetHolder2 is applied instead of RouteHolder. The four
+				' In this path only, PictureZoomSetter is applied instead of RouteHolder. The four
 				' customer fields below are not adjusted here either.
-				AssetHolder2.Apply(picLogo)
+				PictureZoomSetter.Invoke(picLogo)
 			Else
 				If SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))) Then
 					InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691))))
@@ -311,7 +311,7 @@ Partial Public Class arReceiptTaxA404
 			ProtectedSelfHolder040.Apply(txtCurrency, DayHolder.Invoke("", Holder045.Apply(.txtCurrencyDesc)))
 			' The due date goes through more conversion steps than the delivery date below. Both
 			' use a date format read from resources.
-			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(.dtpDueDate)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
+			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(.dtpDueDate)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
 			ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(.dtpDeliveryDate), CType(ResourceReader.ReadInt32(257460), DateFormat))))
 			ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(.txtNotes)))
 			' Both branches set visibility explicitly, so the state never carries over from a

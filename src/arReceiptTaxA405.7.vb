@@ -128,13 +128,13 @@ Partial Public Class arReceiptTaxA405
         ' VB And does not short-circuit. The txtReference comparison runs even when _loadTokenId
         ' does not match, and comparison binds tighter than And, so this reads as (token test) And
         ' (reference test).
-        flag = _loadTokenId = ResourceReader.ReadInt32(260624) And (If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference)), "", ResourceReader.ReadInt32(260628) <> 0) = ResourceReader.ReadInt32(260632), 1, 0) = ResourceReader.ReadInt32(260636))
+        flag = _loadTokenId = ResourceReader.ReadInt32(260624) And (If(SlotHolder106.Invoke(SpaceTrimmer.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference)), "", ResourceReader.ReadInt32(260628) <> 0) = ResourceReader.ReadInt32(260632), 1, 0) = ResourceReader.ReadInt32(260636))
         If flag Then
             TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference))
         Else
             ' txtReference2 is only used when the first test fails. If this test fails as well,
             ' txtDocumentRef keeps its earlier text.
-            flag = If(_loadTokenId = ResourceReader.ReadInt32(260640), 1, 0) = ResourceReader.ReadInt32(260644) And If(SlotHolder106.Invoke(SlotHolder070.Apply(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference2)), "", ResourceReader.ReadInt32(260648) <> 0) = ResourceReader.ReadInt32(260652), 1, 0) = ResourceReader.ReadInt32(260656)
+            flag = If(_loadTokenId = ResourceReader.ReadInt32(260640), 1, 0) = ResourceReader.ReadInt32(260644) And If(SlotHolder106.Invoke(SpaceTrimmer.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference2)), "", ResourceReader.ReadInt32(260648) <> 0) = ResourceReader.ReadInt32(260652), 1, 0) = ResourceReader.ReadInt32(260656)
             If flag Then TextSetter.Apply(txtDocumentRef, Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtReference2))
         End If
 
@@ -147,9 +147,9 @@ Partial Public Class arReceiptTaxA405
             If check Then
                 InstanceHolder113.Apply(picLogo, SelfHolder013.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Apply(picLogo, ResourceReader.ReadInt32(260660) <> 0)
-                ' Only the product-logo path calls AssetHolder2. Every other path calls
+                ' Only the product-logo path calls PictureZoomSetter. Every other path calls
                 ' RouteHolder instead.
-                AssetHolder2.Apply(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 check = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If check Then
@@ -345,7 +345,7 @@ Partial Public Class arReceiptTaxA405
         ProtectedSelfHolder040.Apply(txtPaymentTerms, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTerms)))
         ' The due date goes through more conversions before formatting than the delivery date
         ' does. Each one formats with its own argument read at run time.
-        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder070.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate)))), ResourceReader.ReadInt32(261128))))
+        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate)))), ResourceReader.ReadInt32(261128))))
         ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDeliveryDate), ResourceReader.ReadInt32(261132))))
         ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtRemarks)))
 

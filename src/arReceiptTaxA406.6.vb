@@ -144,11 +144,11 @@ Partial Public Class arReceiptTaxA406
         ' txtTitle is tried first and txtTitleAlt only when this test fails. If neither passes,
         ' txtReceiptTitle keeps its existing text. VB's And does not short-circuit, so both sides
         ' are always evaluated.
-        g = _reportKey = ResourceReader.ReadInt32(264260) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitle)), "", ResourceReader.ReadInt32(264264) <> 0) = ResourceReader.ReadInt32(264268), 1, 0) = ResourceReader.ReadInt32(264272)
+        g = _reportKey = ResourceReader.ReadInt32(264260) And If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitle)), "", ResourceReader.ReadInt32(264264) <> 0) = ResourceReader.ReadInt32(264268), 1, 0) = ResourceReader.ReadInt32(264272)
         If g Then
             TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitle))
         Else
-            g = If(_reportKey = ResourceReader.ReadInt32(264276), 1, 0) = ResourceReader.ReadInt32(264280) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitleAlt)), "", ResourceReader.ReadInt32(264284) <> 0) = ResourceReader.ReadInt32(264288), 1, 0) = ResourceReader.ReadInt32(264292)
+            g = If(_reportKey = ResourceReader.ReadInt32(264276), 1, 0) = ResourceReader.ReadInt32(264280) And If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitleAlt)), "", ResourceReader.ReadInt32(264284) <> 0) = ResourceReader.ReadInt32(264288), 1, 0) = ResourceReader.ReadInt32(264292)
             If g Then TextSetter.Invoke(txtReceiptTitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtTitleAlt))
         End If
 
@@ -162,7 +162,7 @@ Partial Public Class arReceiptTaxA406
             If i Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(264296) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' Fallback order: a second file built from a fixed name, then
                 ' LogoImageHolder.LogoImage when that test fails too.
@@ -356,7 +356,7 @@ Partial Public Class arReceiptTaxA406
         ' The payment date passes through three conversions before formatting, while the receipt
         ' date below is formatted straight from its picker. Each uses its own stored DateFormat
         ' value.
-        ProtectedSelfHolder040.Invoke(txtPaymentDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(f.dtpPaymentDate)))), CType(ResourceReader.ReadInt32(264764), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtPaymentDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(f.dtpPaymentDate)))), CType(ResourceReader.ReadInt32(264764), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(f.dtpReceiptDate), CType(ResourceReader.ReadInt32(264768), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Call("", Holder045.Invoke(f.txtAmountInWords)))
 

@@ -75,11 +75,11 @@ Partial Public Class arReceiptTaxA407
         ' And does not short-circuit here, so the PO-number comparison runs even when the
         ' _defaultFlags test fails. The reference number is only tried when this test fails,
         ' and if neither holds txtReference keeps its designer text.
-        bFlag = _defaultFlags = ConstantTable.ReadInt32(267172) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPoNo)), "", ConstantTable.ReadInt32(267176) <> 0) = ConstantTable.ReadInt32(267180), 1, 0) = ConstantTable.ReadInt32(267184)
+        bFlag = _defaultFlags = ConstantTable.ReadInt32(267172) And If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPoNo)), "", ConstantTable.ReadInt32(267176) <> 0) = ConstantTable.ReadInt32(267180), 1, 0) = ConstantTable.ReadInt32(267184)
         If bFlag Then
             TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtPoNo))
         Else
-            bFlag = If(_defaultFlags = ConstantTable.ReadInt32(267188), 1, 0) = ConstantTable.ReadInt32(267192) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRefNo)), "", ConstantTable.ReadInt32(267196) <> 0) = ConstantTable.ReadInt32(267200), 1, 0) = ConstantTable.ReadInt32(267204)
+            bFlag = If(_defaultFlags = ConstantTable.ReadInt32(267188), 1, 0) = ConstantTable.ReadInt32(267192) And If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRefNo)), "", ConstantTable.ReadInt32(267196) <> 0) = ConstantTable.ReadInt32(267200), 1, 0) = ConstantTable.ReadInt32(267204)
             If bFlag Then TextSetter.Invoke(txtReference, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtRefNo))
         End If
 #End Region
@@ -95,7 +95,7 @@ Partial Public Class arReceiptTaxA407
             If bCheck Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ConstantTable.ReadInt32(267208) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 bCheck = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If bCheck Then
@@ -288,7 +288,7 @@ Partial Public Class arReceiptTaxA407
         ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(frm.txtPhone)))
         ' CType to DateFormat does not validate the table value, so an integer outside the
         ' enum is passed on to the formatting call as it is.
-        ProtectedSelfHolder040.Invoke(txtDocDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frm.dtpDocDate)))), CType(ConstantTable.ReadInt32(267676), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDocDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frm.dtpDocDate)))), CType(ConstantTable.ReadInt32(267676), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frm.dtpDueDate), CType(ConstantTable.ReadInt32(267680), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtRemark, DayHolder.Call("", Holder045.Invoke(frm.txtRemark)))
 

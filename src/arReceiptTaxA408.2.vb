@@ -80,22 +80,22 @@ Partial Public Class arReceiptTaxA408
         Support.FlightHolder.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270116)))
         Support.CreditNotes.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270120)))
         Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270124)))
-        Support.ProtectedSelfHolder019.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270128)))
+        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270128)))
         Support.ContextMenu.Invoke(layout, Support.ConstantTable.GetValue(270132))
 
         ' Paper size codes other than 0, 1 and 2 match no case, so the layout keeps whatever
         ' setting it already had.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Current.PaperSize)
             Case 0
-                Support.Holder1142.Invoke(layout, Support.ConstantTable.GetValue(270136))
+                Support.PaperKindSetter.Invoke(layout, Support.ConstantTable.GetValue(270136))
             Case 1
-                Support.Holder1142.Invoke(layout, Support.ConstantTable.GetValue(270140))
+                Support.PaperKindSetter.Invoke(layout, Support.ConstantTable.GetValue(270140))
             Case 2
-                Support.Holder1142.Invoke(layout, Support.ConstantTable.GetValue(270144))
+                Support.PaperKindSetter.Invoke(layout, Support.ConstantTable.GetValue(270144))
                 ' Only case 2 sets these two extra values; the other cases leave them as they
                 ' were.
                 Support.ZephyrHolder.Invoke(layout, Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270148)))
-                Support.Holder098.Invoke(layout, Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270152)))
+                Support.PaperWidthSetter.Invoke(layout, Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270152)))
         End Select
 
         layout = Support.PageSettingsHolder.PageSettings
@@ -134,7 +134,7 @@ Partial Public Class arReceiptTaxA408
         Support.ProtectedSelfHolder040.Invoke(TotalTextBox, Support.StringTable2.GetString(232))
         ' The customer name is taken from the current document and passed through both helpers
         ' before it reaches the label.
-        Support.TextSetter.Invoke(CustomerLabel, Support.SlotHolder070.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.CustomerName)))
+        Support.TextSetter.Invoke(CustomerLabel, Support.SpaceTrimmer.Invoke(Support.Holder045.Invoke(Support.ReportContext.ActiveDocument.Current.CustomerName)))
     End Sub
 
 #End Region

@@ -121,11 +121,11 @@ Partial Public Class arReceiptTaxA408
         ' txtVatLabel wins when both the _reportFlags test and its own SlotHolder106 test pass.
         ' txtVatLabelAlt is checked only after that fails. If neither passes, txtHeaderFPA keeps
         ' its previous text.
-        blnCondition = (_reportFlags = ConstantTable.ReadInt32(270488)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabel)), "", ConstantTable.ReadInt32(270492) <> 0) = ConstantTable.ReadInt32(270496), 1, 0) = ConstantTable.ReadInt32(270500))
+        blnCondition = (_reportFlags = ConstantTable.ReadInt32(270488)) And (If(SlotHolder106.Execute(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabel)), "", ConstantTable.ReadInt32(270492) <> 0) = ConstantTable.ReadInt32(270496), 1, 0) = ConstantTable.ReadInt32(270500))
         If blnCondition Then
             TextSetter.Invoke(txtHeaderFPA, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabel))
         Else
-            blnCondition = (If(_reportFlags = ConstantTable.ReadInt32(270504), 1, 0) = ConstantTable.ReadInt32(270508)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabelAlt)), "", ConstantTable.ReadInt32(270512) <> 0) = ConstantTable.ReadInt32(270516), 1, 0) = ConstantTable.ReadInt32(270520))
+            blnCondition = (If(_reportFlags = ConstantTable.ReadInt32(270504), 1, 0) = ConstantTable.ReadInt32(270508)) And (If(SlotHolder106.Execute(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabelAlt)), "", ConstantTable.ReadInt32(270512) <> 0) = ConstantTable.ReadInt32(270516), 1, 0) = ConstantTable.ReadInt32(270520))
             If blnCondition Then TextSetter.Invoke(txtHeaderFPA, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.txtVatLabelAlt))
         End If
 
@@ -141,9 +141,9 @@ Partial Public Class arReceiptTaxA408
                 ' changes, the other must change with it.
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.LogoPath)))
                 Holder009.Invoke(picLogo, ConstantTable.ReadInt32(270524) <> 0)
-                ' Only the custom-logo path calls AssetHolder2. Every other logo path calls
+                ' Only the custom-logo path calls PictureZoomSetter. Every other logo path calls
                 ' RouteHolder.
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' This is the fallback when a LogoPath is set but chkCustomLogo is off. It follows
                 ' the same order as the branch at 132: the named file first, then
@@ -341,7 +341,7 @@ Partial Public Class arReceiptTaxA408
         ProtectedSelfHolder040.Invoke(txtTaxOffice, DayHolder.Execute("", Holder045.Invoke(frm.txtTaxOffice)))
         ' The date is converted through several steps before formatting with the ConstantTable
         ' value 270992. The time at 272 is formatted directly with its own value.
-        ProtectedSelfHolder040.Invoke(txtDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDate)))), ConstantTable.ReadInt32(270992))))
+        ProtectedSelfHolder040.Invoke(txtDate, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDate)))), ConstantTable.ReadInt32(270992))))
         ProtectedSelfHolder040.Invoke(txtTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpTime), ConstantTable.ReadInt32(270996))))
         ProtectedSelfHolder040.Invoke(txtNumber, DayHolder.Execute("", Holder045.Invoke(frm.txtNumber)))
 

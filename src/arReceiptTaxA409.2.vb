@@ -34,9 +34,9 @@ Partial Public Class arReceiptTaxA409
         ' Records counted past _pageCount take the first visibility setting and the rest take the
         ' second, so this comparison decides which records are affected.
         If RecordIndex > _pageCount Then
-            Global.Support.InstanceHolder015.SetVisible(eArgs, Global.Support.ResourceReader.ReadInt32(273644) <> 0)
+            Global.Support.FetchEofSetter.Invoke(eArgs, Global.Support.ResourceReader.ReadInt32(273644) <> 0)
         Else
-            Global.Support.InstanceHolder015.SetVisible(eArgs, Global.Support.ResourceReader.ReadInt32(273648) <> 0)
+            Global.Support.FetchEofSetter.Invoke(eArgs, Global.Support.ResourceReader.ReadInt32(273648) <> 0)
         End If
     End Sub
 

@@ -73,11 +73,11 @@ Partial Public Class arReceiptTaxA409
         ' VB And does not short-circuit, so the header text test runs even when
         ' _maxRowsPerPage does not match. txtHeaderB is only tried when this whole condition
         ' fails. If neither passes, lblSubtitle keeps its earlier text.
-        condition = (_maxRowsPerPage = ResourceReader.ReadInt32(273840)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderA)), "", ResourceReader.ReadInt32(273844) <> 0) = ResourceReader.ReadInt32(273848), 1, 0) = ResourceReader.ReadInt32(273852))
+        condition = (_maxRowsPerPage = ResourceReader.ReadInt32(273840)) And (If(SlotHolder106.Execute(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderA)), "", ResourceReader.ReadInt32(273844) <> 0) = ResourceReader.ReadInt32(273848), 1, 0) = ResourceReader.ReadInt32(273852))
         If condition Then
             TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderA))
         Else
-            condition = (If(_maxRowsPerPage = ResourceReader.ReadInt32(273856), 1, 0) = ResourceReader.ReadInt32(273860)) And (If(SlotHolder106.Execute(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderB)), "", ResourceReader.ReadInt32(273864) <> 0) = ResourceReader.ReadInt32(273868), 1, 0) = ResourceReader.ReadInt32(273872))
+            condition = (If(_maxRowsPerPage = ResourceReader.ReadInt32(273856), 1, 0) = ResourceReader.ReadInt32(273860)) And (If(SlotHolder106.Execute(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderB)), "", ResourceReader.ReadInt32(273864) <> 0) = ResourceReader.ReadInt32(273868), 1, 0) = ResourceReader.ReadInt32(273872))
             If condition Then TextSetter.Invoke(lblSubtitle, Holder045.Invoke(ReportContext.ActiveDocument.frmInvoiceDetail.txtHeaderB))
         End If
 
@@ -92,7 +92,7 @@ Partial Public Class arReceiptTaxA409
             If flag Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Execute(DayHolder.Execute(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(273876) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 flag = SlotHolder115.Execute(DayHolder.Execute(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If flag Then
@@ -284,7 +284,7 @@ Partial Public Class arReceiptTaxA409
         ' The issue time goes through several conversions before formatting. The DateFormat
         ' value is a stored number cast to the VB DateFormat enumeration, so it must be a
         ' member of that enumeration.
-        ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder070.Execute(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(invoiceForm.dtpIssueTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(invoiceForm.dtpIssueTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
         ' The delivery date is formatted directly, without the extra conversions used for the
         ' issue time.
         ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(274348), DateFormat))))

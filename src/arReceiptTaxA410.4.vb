@@ -73,11 +73,11 @@ Partial Public Class arReceiptTaxA410
         ' The customer line comes from txtCustomerName for one report key and from
         ' txtTradeName for the other. If the name for the active key fails its check,
         ' txtCustomerName is left as it was.
-        condition = _reportKey = ResourceReader.ReadInt32(277348) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomerName)), "", ResourceReader.ReadInt32(277352) <> 0) = ResourceReader.ReadInt32(277356), 1, 0) = ResourceReader.ReadInt32(277360)
+        condition = _reportKey = ResourceReader.ReadInt32(277348) And If(SlotHolder106.Apply(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomerName)), "", ResourceReader.ReadInt32(277352) <> 0) = ResourceReader.ReadInt32(277356), 1, 0) = ResourceReader.ReadInt32(277360)
         If condition Then
             TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtCustomerName))
         Else
-            condition = If(_reportKey = ResourceReader.ReadInt32(277364), 1, 0) = ResourceReader.ReadInt32(277368) And If(SlotHolder106.Apply(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtTradeName)), "", ResourceReader.ReadInt32(277372) <> 0) = ResourceReader.ReadInt32(277376), 1, 0) = ResourceReader.ReadInt32(277380)
+            condition = If(_reportKey = ResourceReader.ReadInt32(277364), 1, 0) = ResourceReader.ReadInt32(277368) And If(SlotHolder106.Apply(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtTradeName)), "", ResourceReader.ReadInt32(277372) <> 0) = ResourceReader.ReadInt32(277376), 1, 0) = ResourceReader.ReadInt32(277380)
             If condition Then TextSetter.Invoke(txtCustomerName, Holder045.Invoke(ReportContext.ActiveDocument.CurrentForm.txtTradeName))
         End If
 
@@ -89,12 +89,12 @@ Partial Public Class arReceiptTaxA410
         If condition Then
             check = BoolConverter.Invoke(ReportContext.ActiveDocument.CurrentForm.chkShowLogo)
             If check Then
-                ' Only this branch calls AssetHolder2 and skips the InstanceHolder126 calls
+                ' Only this branch calls PictureZoomSetter and skips the InstanceHolder126 calls
                 ' further down. The name, address, data and tax id boxes therefore keep their
                 ' current settings whenever the configured logo is shown.
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Apply(DayHolder.Apply(DatabaseModule.MessageText, RecordStore.Defaults.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(277384) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 check = SlotHolder115.Apply(DayHolder.Apply(DatabaseModule.MessageText, StringTable2.GetString(295691)))
                 If check Then
@@ -289,7 +289,7 @@ Partial Public Class arReceiptTaxA410
         ProtectedSelfHolder040.Invoke(txtPayerId, DayHolder.Apply("", Holder045.Invoke(invoiceForm.txtPayerId)))
         ' The due date passes through more steps than the issue date before InstanceHolder093
         ' is applied. Each date takes its own stored value as the last argument.
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder070.Apply(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoiceForm.dtDueDate)))), ResourceReader.ReadInt32(277852))))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoiceForm.dtDueDate)))), ResourceReader.ReadInt32(277852))))
         ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(invoiceForm.dtIssueDate), ResourceReader.ReadInt32(277856))))
         ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Apply("", Holder045.Invoke(invoiceForm.txtNotes)))
 

@@ -90,13 +90,13 @@ Partial Public Class arReceiptTaxA5
         End If
         ' The first-copy caption needs both the page index test and the txtFirstCopyText test
         ' to pass.
-        flag = _pageIndex = ResourceReader.ReadInt32(281148) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstCopyText)), "", ResourceReader.ReadInt32(281152) <> 0) = ResourceReader.ReadInt32(281156), 1, 0) = ResourceReader.ReadInt32(281160)
+        flag = _pageIndex = ResourceReader.ReadInt32(281148) And If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstCopyText)), "", ResourceReader.ReadInt32(281152) <> 0) = ResourceReader.ReadInt32(281156), 1, 0) = ResourceReader.ReadInt32(281160)
         If flag Then
             TextSetter.Invoke(lblCopy, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtFirstCopyText))
         Else
             ' The second-copy test runs only when the first one fails. If neither passes,
             ' lblCopy keeps its previous text.
-            flag = If(_pageIndex = ResourceReader.ReadInt32(281164), 1, 0) = ResourceReader.ReadInt32(281168) And If(SlotHolder106.Call(SlotHolder070.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondCopyText)), "", ResourceReader.ReadInt32(281172) <> 0) = ResourceReader.ReadInt32(281176), 1, 0) = ResourceReader.ReadInt32(281180)
+            flag = If(_pageIndex = ResourceReader.ReadInt32(281164), 1, 0) = ResourceReader.ReadInt32(281168) And If(SlotHolder106.Call(SpaceTrimmer.Invoke(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondCopyText)), "", ResourceReader.ReadInt32(281172) <> 0) = ResourceReader.ReadInt32(281176), 1, 0) = ResourceReader.ReadInt32(281180)
             If flag Then TextSetter.Invoke(lblCopy, Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtSecondCopyText))
         End If
         flag = SlotHolder115.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile))
@@ -108,7 +108,7 @@ Partial Public Class arReceiptTaxA5
             If check Then
                 InstanceHolder113.Invoke(picLogo, SelfHolder013.Call(DayHolder.Call(DatabaseModule.MessageText, RecordStore.Product.LogoFile)))
                 Holder009.Invoke(picLogo, ResourceReader.ReadInt32(281184) <> 0)
-                AssetHolder2.Invoke(picLogo)
+                PictureZoomSetter.Invoke(picLogo)
             Else
                 ' Fallback order when the logo box is cleared: first the file named by string
                 ' 295691, then LogoImageHolder.LogoImage.
@@ -290,18 +290,18 @@ Partial Public Class arReceiptTaxA5
         If check Then ProtectedSelfHolder040.Invoke(txtCustomerAddress, InstanceHolder095.Call(Holder045.Invoke(invoiceForm.txtAddress), customerCity, customerPin))
         ' The receipt date goes through more conversions than the cheque date at 231, and each
         ' date uses its own stored format argument.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder070.Call(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(invoiceForm.dtpReceiptDate)))), ResourceReader.ReadInt32(281668))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(invoiceForm.dtpReceiptDate)))), ResourceReader.ReadInt32(281668))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(invoiceForm._datePaidPicker), ResourceReader.ReadInt32(281672))))
         check = If(SlotHolder106.Call(Holder045.Invoke(invoiceForm.txtNarration), "", ResourceReader.ReadInt32(281676) <> 0) = ResourceReader.ReadInt32(281680), 1, 0) = ResourceReader.ReadInt32(281684)
         If check Then
             ' This toggles the panel on the invoice screen itself, not a control in the
             ' report.
-            ProtectedSelfHolder136.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281688) <> 0)
+            VisibleStateSetter.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281688) <> 0)
             ProtectedSelfHolder040.Invoke(txtNarration, DayHolder.Call("", Holder045.Invoke(invoiceForm.txtNarration)))
         Else
             ' When there is no narration, txtNarration is not cleared and keeps whatever text
             ' it had.
-            ProtectedSelfHolder136.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281692) <> 0)
+            VisibleStateSetter.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281692) <> 0)
         End If
         check = BoolConverter.Invoke(invoiceForm.chkShowReceiptDate)
         If check Then

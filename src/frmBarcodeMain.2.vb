@@ -33,7 +33,7 @@ Partial Public Class frmBarcodeMain
 
     Private Sub InitializeForm(sender As Object, e As EventArgs) Handles MyBase.Load
         FuelHolder.InvokeStatic(LocaleHolder.InvokeStatic(StringTable2.GetString(538), Support.ConstantTable.ReadSingle(4668), CType(Support.ConstantTable.ReadInt32(4672), FontStyle), CType(Support.ConstantTable.ReadInt32(4676), GraphicsUnit), CByte(Support.ConstantTable.ReadInt32(4680))))
-        Holder049.Invoke(Me, Support.ConstantTable.ReadInt32(4684) <> 0)
+        ControlBoxSetter.Invoke(Me, Support.ConstantTable.ReadInt32(4684) <> 0)
         VesperHolder.Invoke(Me, Support.ConstantTable.ReadInt32(4688) <> 0)
         DrinkHolder.Invoke(Me, Support.ConstantTable.ReadInt32(4692) <> 0)
         DimensionHolder.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4696), FormBorderStyle))
@@ -45,51 +45,51 @@ Partial Public Class frmBarcodeMain
         Call FillSelectionLists()
         Call SetupResultsGrid()
 
-        SlotHolder052.Invoke(FirstOption, Support.ConstantTable.ReadInt32(4704) <> 0)
+        ControlVisibilitySetter.Invoke(FirstOption, Support.ConstantTable.ReadInt32(4704) <> 0)
         ' This must come before LoadRecords, because the state of SecondOption chooses which query
         ' fills the suggestions.
-        SlotHolder052.Invoke(SecondOption, Support.ConstantTable.ReadInt32(4708) <> 0)
+        ControlVisibilitySetter.Invoke(SecondOption, Support.ConstantTable.ReadInt32(4708) <> 0)
         AppFlags.StateFlag = Support.ConstantTable.ReadInt32(4712) <> 0
 
         ' Mode and source are set before the suggestion list is attached. The list is filled
         ' completely before it is handed to SearchBox.
-        InstanceHolder059.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4716), AutoCompleteMode))
-        QuoteHolder2.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4720), AutoCompleteSource))
+        AutoCompleteModeSetter.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4716), AutoCompleteMode))
+        TextBoxAutoCompleteSourceSetter.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4720), AutoCompleteSource))
 
-        Dim suggestions As AutoCompleteStringCollection = SelfHolder126.InvokeStatic()
+        Dim suggestions As AutoCompleteStringCollection = AutoCompleteListFactory.Execute()
         Call LoadRecords(suggestions)
-        InstanceHolder124.Invoke(SearchBox, suggestions)
+        AutoCompleteSourceSetter.Invoke(SearchBox, suggestions)
     End Sub
 
     Private Sub FillSelectionLists()
-        ProtectedSelfHolder110.Invoke(OfferHolder2.Invoke(HeaderControl), Support.ConstantTable.ReadSingle(4724))
-        ProtectedSelfHolder022.Invoke(CaptionLabel, StringTable2.GetString(6474))
+        ColumnStyleWidthSetter.Invoke(FirstColumnStyleGetter.Invoke(HeaderControl), Support.ConstantTable.ReadSingle(4724))
+        ControlTextSetter.Invoke(CaptionLabel, StringTable2.GetString(6474))
         Holder029.Invoke(FirstOption, Support.ConstantTable.ReadInt32(4728) <> 0)
 
         ' The start, end and step come from the table. If the step points away from the end, no
         ' items are added. A zero step never ends.
         For firstIndex As Integer = Support.ConstantTable.ReadInt32(4732) To Support.ConstantTable.ReadInt32(4740) Step Support.ConstantTable.ReadInt32(4736)
-            SlotHolder029.Invoke(InstanceHolder076.Invoke(FirstCombo), firstIndex)
+            ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(FirstCombo), firstIndex)
         Next
         AppearanceHelper.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4744))
 
         For secondIndex As Integer = Support.ConstantTable.ReadInt32(4748) To Support.ConstantTable.ReadInt32(4756) Step Support.ConstantTable.ReadInt32(4752)
-            SlotHolder029.Invoke(InstanceHolder076.Invoke(SecondCombo), secondIndex)
+            ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(SecondCombo), secondIndex)
         Next
         AppearanceHelper.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4760))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6523))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6550))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(ThirdCombo), StringTable2.GetString(6569))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(ThirdCombo), StringTable2.GetString(6523))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(ThirdCombo), StringTable2.GetString(6550))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(ThirdCombo), StringTable2.GetString(6569))
         AppearanceHelper.Invoke(ThirdCombo, Support.ConstantTable.ReadInt32(4764))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6584))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6609))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(FourthCombo), StringTable2.GetString(6632))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(FourthCombo), StringTable2.GetString(6584))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(FourthCombo), StringTable2.GetString(6609))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(FourthCombo), StringTable2.GetString(6632))
         AppearanceHelper.Invoke(FourthCombo, Support.ConstantTable.ReadInt32(4768))
 
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeCombo), StringTable2.GetString(6655))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(BarcodeShapeCombo), StringTable2.GetString(6696))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(BarcodeShapeCombo), StringTable2.GetString(6655))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(BarcodeShapeCombo), StringTable2.GetString(6696))
         AppearanceHelper.Invoke(BarcodeShapeCombo, Support.ConstantTable.ReadInt32(4772))
 
         ' CByte throws OverflowException if the stored value is outside 0 to 255.
@@ -103,22 +103,22 @@ Partial Public Class frmBarcodeMain
     ''' query.
     ''' </summary>
     Private Sub ConfigureAutoComplete()
-        InstanceHolder059.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4788), AutoCompleteMode))
-        QuoteHolder2.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4792), AutoCompleteSource))
+        AutoCompleteModeSetter.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4788), AutoCompleteMode))
+        TextBoxAutoCompleteSourceSetter.Invoke(SearchBox, CType(Support.ConstantTable.ReadInt32(4792), AutoCompleteSource))
 
-        Dim suggestions As AutoCompleteStringCollection = SelfHolder126.InvokeStatic()
+        Dim suggestions As AutoCompleteStringCollection = AutoCompleteListFactory.Execute()
         Call LoadRecords(suggestions)
-        InstanceHolder124.Invoke(SearchBox, suggestions)
+        AutoCompleteSourceSetter.Invoke(SearchBox, suggestions)
     End Sub
 
     Private Sub LoadRecords(suggestions As AutoCompleteStringCollection)
         Dim row As DataRow
 
         ' A new DataSet is made on every call, so rows from an earlier load are never mixed in.
-        DatabaseModule.DataSet = SelfHolder017.InvokeStatic()
+        DatabaseModule.DataSet = DataSetFactory.Invoke()
         ' The connection is opened only when its state equals the stored value. In any other state
         ' it is used as it is.
-        If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = Support.ConstantTable.ReadInt32(4796) Then Holder081.Invoke(DatabaseModule.Connection)
+        If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = Support.ConstantTable.ReadInt32(4796) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
 
         Try
             If BoolConverter.Invoke(SecondOption) Then
@@ -128,27 +128,27 @@ Partial Public Class frmBarcodeMain
             End If
 
             DatabaseModule.Adapter = AdapterHolder.InvokeStatic(DatabaseModule.Command)
-            InstanceHolder002.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
+            DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
 
-            For Each row In CommentHolder.Invoke(WarehouseHolder.Invoke(ProtectedSelfHolder073.Invoke(DatabaseModule.DataSet), Support.ConstantTable.ReadInt32(4800)))
-                SlotHolder059.Invoke(suggestions, SelfHolder134.Invoke(SlotHolder122.Invoke(row, Support.ConstantTable.ReadInt32(4804))))
+            For Each row In CommentHolder.Invoke(WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), Support.ConstantTable.ReadInt32(4800)))
+                AutoCompleteItemAdder.Invoke(suggestions, SelfHolder134.Invoke(RowItemReader.Invoke(row, Support.ConstantTable.ReadInt32(4804))))
             Next
 
         Catch ex As Exception
             ' On any failure a message is shown and the form keeps running. Suggestions added
             ' before the failure stay in the list.
-            SelfHolder112.InvokeStatic(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(4812), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(4816), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(4812), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(4816), MessageBoxIcon))
         Finally
             ' The adapter, command and connection are passed on once the load ends, whether or
             ' not it succeeded. The loop above reads only the DataSet in memory.
-            If DatabaseModule.Adapter IsNot Nothing Then SlotHolder062.Invoke(DatabaseModule.Adapter)
-            If DatabaseModule.Command IsNot Nothing Then SlotHolder062.Invoke(DatabaseModule.Command)
+            If DatabaseModule.Adapter IsNot Nothing Then ObjectDisposer.Invoke(DatabaseModule.Adapter)
+            If DatabaseModule.Command IsNot Nothing Then ObjectDisposer.Invoke(DatabaseModule.Command)
             ColorTheme.Invoke(DatabaseModule.Connection)
         End Try
     End Sub
 
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
-        SlotHolder062.Invoke(Me)
+        ObjectDisposer.Invoke(Me)
     End Sub
 
 End Class

@@ -8,11 +8,11 @@ Partial Class frmBarcodeMain
         ' of the column additions below.
         PageLayout.Invoke(Holder41.Invoke(Me.DataGridViewX1))
         NightjarHolder.Invoke(EquipmentHolder.Invoke(Me.DataGridViewX1))
-        Dim textColumn1 As DataGridViewTextBoxColumn = SlotHolder105.Create()
-        Dim textColumn2 As DataGridViewTextBoxColumn = SlotHolder105.Create()
-        Dim textColumn3 As DataGridViewTextBoxColumn = SlotHolder105.Create()
-        Dim doubleColumn As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn = Holder129.Create()
-        Dim integerColumn As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn = InstanceHolder137.Create()
+        Dim textColumn1 As DataGridViewTextBoxColumn = TextBoxColumnFactory.Create()
+        Dim textColumn2 As DataGridViewTextBoxColumn = TextBoxColumnFactory.Create()
+        Dim textColumn3 As DataGridViewTextBoxColumn = TextBoxColumnFactory.Create()
+        Dim doubleColumn As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn = DoubleInputColumnFactory.Create()
+        Dim integerColumn As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn = IntegerInputColumnFactory.Create()
         Dim buttonColumn As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn = ToolbarState.Create()
         Dim gridColumns As DataGridViewColumnCollection = EquipmentHolder.Invoke(Me.DataGridViewX1)
         ' The column count and the six slot indices are read from consecutive stored values
@@ -28,76 +28,76 @@ Partial Class frmBarcodeMain
         newColumns(ResourceReader.ReadInt32(5012)) = doubleColumn
         newColumns(ResourceReader.ReadInt32(5016)) = integerColumn
         newColumns(ResourceReader.ReadInt32(5020)) = buttonColumn
-        Holder0332.Invoke(gridColumns, newColumns)
+        ColumnRangeAdder.Invoke(gridColumns, newColumns)
 
-        SlotHolder076.Invoke(textColumn1, StringTable2.GetString(8966))
+        ColumnNameSetter.Invoke(textColumn1, StringTable2.GetString(8966))
         TillCounts.Invoke(textColumn1, StringTable2.GetString(8966))
         ' Any nonzero stored value becomes True. The same rule holds for every flag read with
         ' "<> 0" below.
         MilestoneHolder.Invoke(textColumn1, ResourceReader.ReadInt32(5024) <> 0)
 
-        SlotHolder076.Invoke(textColumn2, StringTable2.GetString(8985))
+        ColumnNameSetter.Invoke(textColumn2, StringTable2.GetString(8985))
         TillCounts.Invoke(textColumn2, StringTable2.GetString(9336))
         OpeningBalance.Invoke(textColumn2, ResourceReader.ReadInt32(5028) <> 0)
 
-        SlotHolder076.Invoke(textColumn3, StringTable2.GetString(9004))
+        ColumnNameSetter.Invoke(textColumn3, StringTable2.GetString(9004))
         TillCounts.Invoke(textColumn3, StringTable2.GetString(9357))
         OpeningBalance.Invoke(textColumn3, ResourceReader.ReadInt32(5032) <> 0)
 
-        SlotHolder076.Invoke(doubleColumn, StringTable2.GetString(9027))
+        ColumnNameSetter.Invoke(doubleColumn, StringTable2.GetString(9027))
         TillCounts.Invoke(doubleColumn, StringTable2.GetString(9378))
         ' CType does not check that the stored number is a defined
         ' DataGridViewContentAlignment member. It is passed through as read, and the enum
         ' casts below work the same way.
-        InstanceHolder044.Invoke(ProtectedSelfHolder066.Invoke(RefundQueue.Invoke(doubleColumn)), CType(ResourceReader.ReadInt32(5036), DataGridViewContentAlignment))
-        InstanceHolder044.Invoke(MarginSetting.Invoke(doubleColumn), CType(ResourceReader.ReadInt32(5040), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Invoke(doubleColumn)), CType(ResourceReader.ReadInt32(5036), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(MarginSetting.Invoke(doubleColumn), CType(ResourceReader.ReadInt32(5040), DataGridViewContentAlignment))
         AuditTrail.Invoke(MarginSetting.Invoke(doubleColumn), StringTable2.GetString(9403))
         OpeningBalance.Invoke(doubleColumn, ResourceReader.ReadInt32(5044) <> 0)
 
-        SlotHolder076.Invoke(integerColumn, StringTable2.GetString(9046))
+        ColumnNameSetter.Invoke(integerColumn, StringTable2.GetString(9046))
         TillCounts.Invoke(integerColumn, StringTable2.GetString(9408))
         ' This repeats the double column's alignment steps, but with its own stored values.
-        InstanceHolder044.Invoke(ProtectedSelfHolder066.Invoke(RefundQueue.Invoke(integerColumn)), CType(ResourceReader.ReadInt32(5048), DataGridViewContentAlignment))
-        InstanceHolder044.Invoke(MarginSetting.Invoke(integerColumn), CType(ResourceReader.ReadInt32(5052), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Invoke(integerColumn)), CType(ResourceReader.ReadInt32(5048), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(MarginSetting.Invoke(integerColumn), CType(ResourceReader.ReadInt32(5052), DataGridViewContentAlignment))
         OpeningBalance.Invoke(integerColumn, ResourceReader.ReadInt32(5056) <> 0)
-        Holder40.Invoke(integerColumn, ResourceReader.ReadInt32(5060))
+        IntegerColumnMinimumSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5060))
         LocaleSettings.Invoke(integerColumn, ResourceReader.ReadInt32(5064))
         ExchangeRateHolder.Invoke(integerColumn, ResourceReader.ReadInt32(5068))
 
         TillCounts.Invoke(buttonColumn, "")
-        Holder001.Invoke(buttonColumn, StringTable2.GetString(9435))
-        SlotHolder076.Invoke(buttonColumn, StringTable2.GetString(9452))
-        SlotHolder129.Invoke(buttonColumn, ResourceReader.ReadInt32(5072) <> 0)
-        Holder106.Invoke(buttonColumn, ResourceReader.ReadInt32(5076))
+        ButtonColumnTextSetter.Invoke(buttonColumn, StringTable2.GetString(9435))
+        ColumnNameSetter.Invoke(buttonColumn, StringTable2.GetString(9452))
+        ButtonColumnTextUsageSetter.Invoke(buttonColumn, ResourceReader.ReadInt32(5072) <> 0)
+        ColumnWidthSetter.Invoke(buttonColumn, ResourceReader.ReadInt32(5076))
         OpeningBalance.Invoke(buttonColumn, ResourceReader.ReadInt32(5080) <> 0)
 
         Dim grid As DevComponents.DotNetBar.Controls.DataGridViewX = Me.DataGridViewX1
         LedgerPosting.Invoke(grid, ResourceReader.ReadInt32(5084) <> 0)
-        Holder024.Invoke(grid, ResourceReader.ReadInt32(5088) <> 0)
-        ProtectedSelfHolder144.Invoke(grid, ResourceReader.ReadInt32(5092) <> 0)
+        AllowUserToDeleteRowsSetter.Invoke(grid, ResourceReader.ReadInt32(5088) <> 0)
+        AllowUserToResizeRowsSetter.Invoke(grid, ResourceReader.ReadInt32(5092) <> 0)
         CheckHandler.Invoke(grid, ResourceReader.ReadInt32(5096) <> 0)
         YellowthroatHolder.Invoke(grid, ResourceReader.ReadInt32(5100) <> 0)
-        InstanceHolder019.Invoke(grid, CType(ResourceReader.ReadInt32(5104), DataGridViewSelectionMode))
-        Holder0342.Invoke(grid, ResourceReader.ReadInt32(5108) <> 0)
+        GridSelectionModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(5104), DataGridViewSelectionMode))
+        DataGridViewMultiSelectSetter.Invoke(grid, ResourceReader.ReadInt32(5108) <> 0)
         ' This reads the same string entry as the cell-style font at the end, so both fonts
         ' change together if that entry changes.
-        InstanceHolder006.Invoke(grid, SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5112)))
+        GridFontSetter.Invoke(grid, SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5112)))
         IbexHolder.Invoke(grid, CType(ResourceReader.ReadInt32(5116), DataGridViewColumnHeadersHeightSizeMode))
-        SlotHolder061.Invoke(grid, ResourceReader.ReadInt32(5120) <> 0)
-        AgingHolder.Invoke(Holder0942.Invoke(grid), ResourceReader.ReadInt32(5124))
-        SlotHolder110.Invoke(Holder0942.Invoke(grid), ResourceReader.ReadInt32(5128))
-        ProtectedSelfHolder119.Invoke(grid, ResourceReader.ReadInt32(5132))
-        InstanceHolder123.Invoke(grid, ResourceReader.ReadInt32(5136) <> 0)
-        Holder1272.Invoke(SlotHolder011.Invoke(grid), Color.Empty)
-        SummaryPanel.Invoke(Holder26.Invoke(grid), SlotHolder127.Create())
-        Holder1272.Invoke(Holder117.Invoke(grid), InstanceHolder110.Create())
-        Holder31.Invoke(Holder117.Invoke(grid), GiftWrapOptions.Create())
-        Holder20.Invoke(grid, CType(ResourceReader.ReadInt32(5140), DataGridViewAutoSizeColumnsMode))
-        SlotHolder089.Invoke(grid)
-        SummaryPanel.Invoke(ShipmentHolder.Invoke(grid), SelfHolder082.Create())
+        RowHeadersVisibleSetter.Invoke(grid, ResourceReader.ReadInt32(5120) <> 0)
+        AgingHolder.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(5124))
+        RowMinimumHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(5128))
+        ColumnHeadersHeightSetter.Invoke(grid, ResourceReader.ReadInt32(5132))
+        HeaderVisualStylesSetter.Invoke(grid, ResourceReader.ReadInt32(5136) <> 0)
+        CellStyleBackColorSetter.Invoke(RowsDefaultCellStyleGetter.Invoke(grid), Color.Empty)
+        SummaryPanel.Invoke(AlternatingRowsStyleReader.Invoke(grid), SelectedItemBackColorGetter.Create())
+        CellStyleBackColorSetter.Invoke(DefaultCellStyleGetter.Invoke(grid), WhiteColorGetter.Invoke())
+        CellForeColorSetter.Invoke(DefaultCellStyleGetter.Invoke(grid), GiftWrapOptions.Create())
+        AutoSizeColumnsModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(5140), DataGridViewAutoSizeColumnsMode))
+        ColumnAutoResizer.Invoke(grid)
+        SummaryPanel.Invoke(ShipmentHolder.Invoke(grid), SelectionColorGetter.Create())
 
         Dim cellStyle As DataGridViewCellStyle = ShiftReports.Invoke(grid)
-        SummaryPanel.Invoke(cellStyle, SlotHolder108.Create())
+        SummaryPanel.Invoke(cellStyle, HighlightColorGetter.Create())
         ShippingRates.Invoke(cellStyle, GiftWrapOptions.Create())
         OnyxHolder.Invoke(cellStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5144), CType(ResourceReader.ReadInt32(5148), FontStyle)))
     End Sub

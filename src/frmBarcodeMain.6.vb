@@ -20,16 +20,16 @@ Partial Public Class frmBarcodeMain
             DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(10078), Replace(barcode, "'", "''"), StringTable2.GetString(10035))
         End If
         condition = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(5160)
-        If condition Then Holder081.Invoke(DatabaseModule.Connection)
+        If condition Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         cmd = PlanHolder.Execute()
-        Holder49.Invoke(cmd, DatabaseModule.Connection)
+        CommandConnectionSetter.Invoke(cmd, DatabaseModule.Connection)
         StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
-        DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+        DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmd)
         Try
         ' The row count is taken before the grid changes. It serves both as the index the new row
         ' is expected to land at and as the value stored in that row's first cell.
         rowCount = KestrelHolder.GetLimit(dgvMain)
-        Dim hasRows As Boolean = InstanceHolder109.Invoke(DatabaseModule.Reader)
+        Dim hasRows As Boolean = DataReaderAdvancer.Invoke(DatabaseModule.Reader)
         condition = RavenHolder.Invoke(DatabaseModule.Reader)
         If condition Then
             found = ResourceReader.ReadInt32(5164) <> 0
@@ -51,10 +51,10 @@ Partial Public Class frmBarcodeMain
                     ' This early return skips the shared cleanup at the end, so the reader and
                     ' command are released here before leaving.
                     If If(KestrelHolder.GetLimit(dgvMain) < ResourceReader.ReadInt32(5200), 1, 0) = ResourceReader.ReadInt32(5204) Then
-                        Dim answer As DialogResult = SelfHolder112.Execute(StringTable2.GetString(9079), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(5208), MessageBoxButtons), CType(ResourceReader.ReadInt32(5212), MessageBoxIcon))
+                        Dim answer As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(9079), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(5208), MessageBoxButtons), CType(ResourceReader.ReadInt32(5212), MessageBoxIcon))
                         ReaderCloser.Invoke(DatabaseModule.Reader)
-                        SlotHolder062.Invoke(cmd)
-                        Holder114.Invoke(Txt_ScanCode)
+                        ObjectDisposer.Invoke(cmd)
+                        TextResetter.Invoke(Txt_ScanCode)
                         Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
                         result = ResourceReader.ReadInt32(5216) <> 0
                         Return result
@@ -63,28 +63,28 @@ Partial Public Class frmBarcodeMain
                 Dim rows As DataGridViewRowCollection = Holder41.Invoke(dgvMain)
                 values = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(5220))
                 values(ResourceReader.ReadInt32(5224)) = rowCount
-                Dim newIndex As Integer = ProtectedSelfHolder130.Invoke(rows, values)
+                Dim newIndex As Integer = GridRowAdder.Invoke(rows, values)
                 ' All cells are written to the row at the index captured before the add, not to
                 ' the index the add call returns.
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5228)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5232)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8985))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5236)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9004))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5228)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5232)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8985))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5236)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9004))))
                 ' The numeric field goes through a Double conversion and a format string before
                 ' display, so a non-numeric value fails here.
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5240)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9027)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5244)), StringTable2.GetString(9059))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5240)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9027)))), StringTable2.GetString(10638)))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5244)), StringTable2.GetString(9059))
                 result = ResourceReader.ReadInt32(5248) <> 0
             End If
         End If
         Catch
             ReaderCloser.Invoke(DatabaseModule.Reader)
-            SlotHolder062.Invoke(cmd)
+            ObjectDisposer.Invoke(cmd)
             Throw
         End Try
         ' Every path that does not return early ends here. The reader and command are released,
         ' and the scan box is cleared and refocused for the next code.
         ReaderCloser.Invoke(DatabaseModule.Reader)
-        SlotHolder062.Invoke(cmd)
+        ObjectDisposer.Invoke(cmd)
         SlotHolder075.Invoke(Txt_ScanCode, "")
         Dim focusedAfter As Boolean = Holder043.Invoke(Txt_ScanCode)
         Return result
@@ -93,7 +93,7 @@ Partial Public Class frmBarcodeMain
     Private Sub HandleGridCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles listBarcode.CellClick
         Dim columnIndex As Integer = LineItemHolder.Invoke(e)
         If columnIndex = ResourceReader.ReadInt32(5252) Then
-            RemoveGridRow(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(dgvMain), LineItemHolder.Invoke(e))))
+            RemoveGridRow(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(EquipmentHolder.Invoke(dgvMain), LineItemHolder.Invoke(e))))
             Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
         End If
     End Sub
@@ -101,13 +101,13 @@ Partial Public Class frmBarcodeMain
     Private Sub RemoveGridRow(value As String)
         ' The current row is removed only when the passed cell value compares as required against
         ' the stored string.
-        If SlotHolder106.Execute(value, StringTable2.GetString(9452), ResourceReader.ReadInt32(5256) <> 0) = ResourceReader.ReadInt32(5260) Then LedgerEntryHolder.Invoke(Holder41.Invoke(dgvMain), InstanceHolder067.Invoke(dgvMain))
+        If SlotHolder106.Execute(value, StringTable2.GetString(9452), ResourceReader.ReadInt32(5256) <> 0) = ResourceReader.ReadInt32(5260) Then LedgerEntryHolder.Invoke(Holder41.Invoke(dgvMain), CurrentRowReader.Invoke(dgvMain))
         Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
     End Sub
 
     Private Sub HandleKeyDownLookup(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(5264) Then
-            Dim found As Boolean = LookupBarcode(Holder45.Invoke(Txt_ScanCode))
+            Dim found As Boolean = LookupBarcode(ControlTextGetter.Invoke(Txt_ScanCode))
             ' A lookup started by key-down leaves no selection behind for a later key-press to
             ' reuse.
             DatabaseModule.UserName = ""
@@ -124,7 +124,7 @@ Partial Public Class frmBarcodeMain
 
     Private Sub HandleKeyPressInput(sender As Object, e As KeyPressEventArgs) Handles txtSearch.KeyPress
         ' Nothing happens when the scan box is empty or when its text passes the numeric test.
-        Dim condition As Boolean = SlotHolder106.Execute(SelfHolder042.Execute(Holder45.Invoke(Txt_ScanCode)), "", ResourceReader.ReadInt32(5268) <> 0) = ResourceReader.ReadInt32(5272) Or DoubleConverter.Execute(SelfHolder042.Execute(SelfHolder007.Execute(ReportExporter.Invoke(Holder45.Invoke(Txt_ScanCode))))) = ResourceReader.ReadDouble(5276)
+        Dim condition As Boolean = SlotHolder106.Execute(SelfHolder042.Execute(ControlTextGetter.Invoke(Txt_ScanCode)), "", ResourceReader.ReadInt32(5268) <> 0) = ResourceReader.ReadInt32(5272) Or DoubleConverter.Execute(SelfHolder042.Execute(SelfHolder007.Execute(ReportExporter.Invoke(ControlTextGetter.Invoke(Txt_ScanCode))))) = ResourceReader.ReadDouble(5276)
         If condition Then
         Else
             condition = InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(5284)
@@ -132,12 +132,12 @@ Partial Public Class frmBarcodeMain
                 LoginValidator.Invoke(e, ResourceReader.ReadInt32(5288) <> 0)
                 ' Three strings are stripped from the typed code before lookup, each as a separate
                 ' replace on the current text.
-                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(Txt_ScanCode)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(5292), ResourceReader.ReadInt32(5296), CType(ResourceReader.ReadInt32(5300), CompareMethod)))
-                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(Txt_ScanCode)), StringTable2.GetString(10647), "", ResourceReader.ReadInt32(5304), ResourceReader.ReadInt32(5308), CType(ResourceReader.ReadInt32(5312), CompareMethod)))
-                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(Holder45.Invoke(Txt_ScanCode)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(5316), ResourceReader.ReadInt32(5320), CType(ResourceReader.ReadInt32(5324), CompareMethod)))
-                condition = LookupBarcode(Holder45.Invoke(Txt_ScanCode))
+                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(ControlTextGetter.Invoke(Txt_ScanCode)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(5292), ResourceReader.ReadInt32(5296), CType(ResourceReader.ReadInt32(5300), CompareMethod)))
+                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(ControlTextGetter.Invoke(Txt_ScanCode)), StringTable2.GetString(10647), "", ResourceReader.ReadInt32(5304), ResourceReader.ReadInt32(5308), CType(ResourceReader.ReadInt32(5312), CompareMethod)))
+                SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(ControlTextGetter.Invoke(Txt_ScanCode)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(5316), ResourceReader.ReadInt32(5320), CType(ResourceReader.ReadInt32(5324), CompareMethod)))
+                condition = LookupBarcode(ControlTextGetter.Invoke(Txt_ScanCode))
                 If condition Then
-                    Holder114.Invoke(Txt_ScanCode)
+                    TextResetter.Invoke(Txt_ScanCode)
                 Else
                     DatabaseModule.UserName = ""
                     ' The lookup reads IsLookupPending at its start to pick which query text to

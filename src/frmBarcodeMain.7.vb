@@ -36,20 +36,20 @@ Partial Public Class frmBarcodeMain
         If blnCheck Then
         Else
             blnCheck = YewHolder.Run(DatabaseModule.Connection) = ResourceReader.ReadInt32(5392)
-            If blnCheck Then Holder081.Run(DatabaseModule.Connection)
+            If blnCheck Then ConnectionOpener.Invoke(DatabaseModule.Connection)
             DatabaseModule.SqlText = StringTable2.GetString(10653)
-            DatabaseModule.Adapter = SharedHolder082.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
-            DatabaseModule.DataSet = SelfHolder017.Invoke()
-            Dim intFill As Integer = InstanceHolder002.Run(DatabaseModule.Adapter, DatabaseModule.DataSet)
-            dtSettings = WarehouseHolder.Run(ProtectedSelfHolder073.Run(DatabaseModule.DataSet), ResourceReader.ReadInt32(5396))
+            DatabaseModule.Adapter = DataAdapterFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
+            DatabaseModule.DataSet = DataSetFactory.Invoke()
+            Dim intFill As Integer = DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
+            dtSettings = WarehouseHolder.Run(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(5396))
             ' The setting is stored in RecordStore.Defaults.BarcodeSettings before the rows are
             ' checked or any layout is built.
             RecordStore.Defaults.BarcodeSettings = SelfHolder134.Run(InstanceHolder022.Run(RowAccessor.Run(CommentHolder.Run(dtSettings), ResourceReader.ReadInt32(5400)), StringTable2.GetString(10821)))
             dtSettings = DataTableHolder.Value
             ' The dataset and adapter are released before the row loop. An early exit from the
             ' loop then leaves neither behind.
-            InstanceHolder062.Run(DatabaseModule.DataSet)
-            SlotHolder062.Run(DatabaseModule.Adapter)
+            ResourceDisposer.Invoke(DatabaseModule.DataSet)
+            ObjectDisposer.Invoke(DatabaseModule.Adapter)
             ' Every grid row is checked before anything is built. The first row whose cell is
             ' empty shows a message and ends the handler, so no layout is built and the panel
             ' stays as it was.
@@ -57,7 +57,7 @@ Partial Public Class frmBarcodeMain
                 blnCheck = OpalHolder.Invoke(CellValueReader.Run(InstanceHolder104.Run(InstanceHolder134.Run(NoddyHolder.Run(Holder41.Run(grdPrintItem), intRow)), ResourceReader.ReadInt32(5412))), "", ResourceReader.ReadInt32(5416) <> 0)
                 If blnCheck Then
                     ' The message shows intRow plus an offset, not the raw loop index.
-                    Dim oResult As System.Windows.Forms.DialogResult = SelfHolder112.Invoke(InstanceHolder095.Invoke(StringTable2.GetString(10830), SelfHolder007.Invoke(intRow + ResourceReader.ReadInt32(5420)), StringTable2.GetString(10887)), StringTable2.GetString(3688), ResourceReader.ReadInt32(5424), ResourceReader.ReadInt32(5428))
+                    Dim oResult As System.Windows.Forms.DialogResult = MessageBoxPrompter.Invoke(InstanceHolder095.Invoke(StringTable2.GetString(10830), SelfHolder007.Invoke(intRow + ResourceReader.ReadInt32(5420)), StringTable2.GetString(10887)), StringTable2.GetString(3688), ResourceReader.ReadInt32(5424), ResourceReader.ReadInt32(5428))
                     Exit Sub
                 End If
             Next
@@ -66,29 +66,29 @@ Partial Public Class frmBarcodeMain
                 ' still runs.
                 Select Case ConfigLevel
                     Case 0
-                        oBarcodeA4 = Holder092.Invoke()
+                        oBarcodeA4 = BarcodeA4ReportFactory.Invoke()
                         DateRangePicker.Run(oBarcodeA4)
-                        BankDeposits.Run(arvBarcode, Holder0842.Run(oBarcodeA4))
+                        BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeA4))
                     Case 1
                         oBarcodeHorseA5 = EpochHolder.Invoke()
                         DateRangePicker.Run(oBarcodeHorseA5)
-                        BankDeposits.Run(arvBarcode, Holder0842.Run(oBarcodeHorseA5))
+                        BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeHorseA5))
                     Case 2
-                        oBarcodeHorseA7 = SelfHolder099.Invoke()
+                        oBarcodeHorseA7 = BarcodeHorseA7ReportFactory.Invoke()
                         DateRangePicker.Run(oBarcodeHorseA7)
-                        BankDeposits.Run(arvBarcode, Holder0842.Run(oBarcodeHorseA7))
+                        BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeHorseA7))
                     Case 3
-                        oBarcodeElephantA7 = CourierHolder2.Invoke()
+                        oBarcodeElephantA7 = ElephantA7LabelFactory.Invoke()
                         DateRangePicker.Run(oBarcodeElephantA7)
-                        BankDeposits.Run(arvBarcode, Holder0842.Run(oBarcodeElephantA7))
+                        BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeElephantA7))
                 End Select
             Catch ex As Exception
                 ' A failure while building a layout is only shown. Execution continues to the
                 ' panel switch.
-                Dim oResult As System.Windows.Forms.DialogResult = SelfHolder112.Invoke(ConsignmentHolder.Run(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
+                Dim oResult As System.Windows.Forms.DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Run(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
             End Try
             ' This runs after the Try whether or not building the layout failed.
-            LabelPrinter2.Run(pnlMain, btnPrint)
+            ControlTabSelector.Invoke(pnlMain, btnPrint)
         End If
     End Sub
 
@@ -100,52 +100,52 @@ Partial Public Class frmBarcodeMain
     End Sub
 
     Private Sub ApplyFormDefaults(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SlotHolder062.Run(Me)
+        ObjectDisposer.Invoke(Me)
         XericHolder.Invoke(Me)
     End Sub
 
     Private Sub ConfigureStandardMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA4.Click
-        ProtectedSelfHolder022.Run(lblMode, StringTable2.GetString(10944))
+        ControlTextSetter.Invoke(lblMode, StringTable2.GetString(10944))
         ' CByte throws OverflowException if the value read is outside 0 to 255. The value must
         ' match a case in PrintBarcodes, or nothing is printed.
         ConfigLevel = CByte(ResourceReader.ReadInt32(5444))
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5448) <> 0)
-        ProtectedSelfHolder136.Run(chkXAlignment, ResourceReader.ReadInt32(5452) <> 0)
+        VisibleStateSetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5452) <> 0)
         Holder029.Run(chkXAlignment, ResourceReader.ReadInt32(5456) <> 0)
-        ProtectedSelfHolder136.Run(cmbAlignment, ResourceReader.ReadInt32(5460) <> 0)
+        VisibleStateSetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5460) <> 0)
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5464) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5468) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5472) <> 0)
-        LabelPrinter2.Run(pnlMain, txtBarcode)
+        ControlTabSelector.Invoke(pnlMain, txtBarcode)
     End Sub
 
     Private Sub ConfigureSecondMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA5Horse.Click
         ConfigLevel = CByte(ResourceReader.ReadInt32(5476))
-        ProtectedSelfHolder022.Run(lblMode, StringTable2.GetString(10991))
+        ControlTextSetter.Invoke(lblMode, StringTable2.GetString(10991))
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5480) <> 0)
-        ProtectedSelfHolder136.Run(chkXAlignment, ResourceReader.ReadInt32(5484) <> 0)
+        VisibleStateSetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5484) <> 0)
         Holder029.Run(chkXAlignment, ResourceReader.ReadInt32(5488) <> 0)
-        ProtectedSelfHolder136.Run(cmbAlignment, ResourceReader.ReadInt32(5492) <> 0)
+        VisibleStateSetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5492) <> 0)
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5496) <> 0)
         Dim cmbTarget As System.Windows.Forms.ComboBox = cmbAlignment
         Dim ptLocation As System.Drawing.Point
         ' Only the second and fourth modes move cmbAlignment. The standard and third modes leave
         ' it wherever it last was.
         GoodsReceiptHolder.Invoke(ptLocation, ResourceReader.ReadInt32(5500), ResourceReader.ReadInt32(5504))
-        InstanceHolder031.Run(cmbTarget, ptLocation)
+        ControlLocationSetter.Invoke(cmbTarget, ptLocation)
         ' lblAlignment was already set above in this handler. This later call is the one that
         ' stands.
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5508) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5512) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5516) <> 0)
-        LabelPrinter2.Run(pnlMain, txtBarcode)
+        ControlTabSelector.Invoke(pnlMain, txtBarcode)
     End Sub
 
     Private Sub ConfigureThirdMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA7Horse.Click
         ConfigLevel = CByte(ResourceReader.ReadInt32(5520))
-        ProtectedSelfHolder022.Run(lblMode, StringTable2.GetString(6474))
+        ControlTextSetter.Invoke(lblMode, StringTable2.GetString(6474))
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5524) <> 0)
-        ' Unlike the other modes, this one does not call ProtectedSelfHolder136 on chkXAlignment
+        ' Unlike the other modes, this one does not call VisibleStateSetter on chkXAlignment
         ' or cmbAlignment. Those settings carry over from the previous mode.
         Holder029.Run(chkXAlignment, ResourceReader.ReadInt32(5528) <> 0)
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5532) <> 0)
@@ -153,39 +153,39 @@ Partial Public Class frmBarcodeMain
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5536) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5540) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5544) <> 0)
-        LabelPrinter2.Run(pnlMain, txtBarcode)
+        ControlTabSelector.Invoke(pnlMain, txtBarcode)
     End Sub
 
     Private Sub ConfigureFourthMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA7Elephant.Click
         ConfigLevel = CByte(ResourceReader.ReadInt32(5548))
-        ProtectedSelfHolder022.Run(lblMode, StringTable2.GetString(11038))
+        ControlTextSetter.Invoke(lblMode, StringTable2.GetString(11038))
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5552) <> 0)
-        ProtectedSelfHolder136.Run(chkXAlignment, ResourceReader.ReadInt32(5556) <> 0)
+        VisibleStateSetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5556) <> 0)
         Holder029.Run(chkXAlignment, ResourceReader.ReadInt32(5560) <> 0)
-        ProtectedSelfHolder136.Run(cmbAlignment, ResourceReader.ReadInt32(5564) <> 0)
+        VisibleStateSetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5564) <> 0)
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5568) <> 0)
         Dim cmbTarget As System.Windows.Forms.ComboBox = cmbAlignment
         Dim ptLocation As System.Drawing.Point
         GoodsReceiptHolder.Invoke(ptLocation, ResourceReader.ReadInt32(5572), ResourceReader.ReadInt32(5576))
-        InstanceHolder031.Run(cmbTarget, ptLocation)
+        ControlLocationSetter.Invoke(cmbTarget, ptLocation)
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5580) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5584) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5588) <> 0)
-        LabelPrinter2.Run(pnlMain, txtBarcode)
+        ControlTabSelector.Invoke(pnlMain, txtBarcode)
     End Sub
 
     Private Sub RefreshBarcodeGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemLoadData.Click
         SetupResultsGrid()
-        Dim colTarget As System.Windows.Forms.DataGridViewColumn = InstanceHolder035.Run(EquipmentHolder.Run(grdPrintItem), StringTable2.GetString(9452))
-        Holder106.Run(colTarget, ResourceReader.ReadInt32(5592))
+        Dim colTarget As System.Windows.Forms.DataGridViewColumn = ColumnByNameGetter.Invoke(EquipmentHolder.Run(grdPrintItem), StringTable2.GetString(9452))
+        ColumnWidthSetter.Invoke(colTarget, ResourceReader.ReadInt32(5592))
         colTarget = DataGridViewColumnHolder.Column
         LoadBarcodeGrid(ResourceReader.ReadInt32(5596) <> 0)
-        LabelPrinter2.Run(pnlMain, txtBarcode)
+        ControlTabSelector.Invoke(pnlMain, txtBarcode)
     End Sub
 
     Private Sub ApplyFormSettingsOnShown(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Same steps as ApplyFormDefaults. Change both together.
-        SlotHolder062.Run(Me)
+        ObjectDisposer.Invoke(Me)
         XericHolder.Invoke(Me)
     End Sub
 End Class

@@ -53,7 +53,7 @@ Partial Public Class frmBarcodeMain
     Private FilePath As String
     Private SelectedStyle As String
     Private ReportStream As Stream
-    Private SettingsPath As String = Global.Support.DayHolder.Invoke(Global.Support.StringDateHelpers.NormalizeText(Global.Support.SelfHolder074.Invoke()), Global.Support.StringTable2.GetString(11213))
+    Private SettingsPath As String = Global.Support.DayHolder.Invoke(Global.Support.StringDateHelpers.NormalizeText(Global.Support.StartupPathGetter.Invoke()), Global.Support.StringTable2.GetString(11213))
     Private ContextObject As Object
     ''' <summary>
     ''' CByte throws an OverflowException if the stored value is outside 0 to 255, which fails

@@ -20,17 +20,17 @@ Partial Public Class frmCashDetail
         Dim headerText As String
         Dim showTotal As Boolean
         Dim titleText, dayText As String
-        Dim table As DataTable = WarehouseHolder2.Execute(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(19067), StringTable2.GetString(19088), StringTable2.GetString(19107), StringTable2.GetString(19124), StringTable2.GetString(19145))
-        titleText = SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11900)), ConstantTable.ReadInt32(11904)))
+        Dim table As DataTable = NumberingFormatReader.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(19067), StringTable2.GetString(19088), StringTable2.GetString(19107), StringTable2.GetString(19124), StringTable2.GetString(19145))
+        titleText = SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11900)), ConstantTable.ReadInt32(11904)))
         ' Starting empty means the text joined at the end never gets Nothing when the flag row
         ' is false.
         headerText = ""
         Dim dayCount As Integer
         Dim parts As String()
-        If Holder03.Invoke(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11908)), ConstantTable.ReadInt32(11912))) Then headerText = StringTable2.GetString(3428)
+        If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11908)), ConstantTable.ReadInt32(11912))) Then headerText = StringTable2.GetString(3428)
         dayText = ""
-        If Holder03.Invoke(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11916)), ConstantTable.ReadInt32(11920))) Then
-            dayCount = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
+        If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11916)), ConstantTable.ReadInt32(11920))) Then
+            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
             ' A count below the threshold is shifted up by a fixed amount before formatting,
             ' so the shown day value stays in the expected range.
             If dayCount < ConstantTable.ReadInt32(11928) Then dayCount = dayCount + ConstantTable.ReadInt32(11932)
@@ -38,12 +38,12 @@ Partial Public Class frmCashDetail
         End If
         ' CByte throws an OverflowException if the stored decimals setting is outside 0 to
         ' 255.
-        decimals = CByte(Holder23.Invoke(SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11940)), ConstantTable.ReadInt32(11944)))))
+        decimals = CByte(ValueToDoubleConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11940)), ConstantTable.ReadInt32(11944)))))
         ' The period line is built before the branch because the query text in the total
         ' branch embeds it.
         periodText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ConstantTable.ReadInt32(11948))
         periodText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), periodText), ConstantTable.ReadInt32(11952))
-        showTotal = Holder0802.Invoke(SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11956)), ConstantTable.ReadInt32(11960))))
+        showTotal = TextToBooleanConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11956)), ConstantTable.ReadInt32(11960))))
         ' This check runs twice. The first time it picks the figure query, and the second time
         ' it picks the text layout. Both must test the same flag, or the layout won't match
         ' the query.
@@ -52,7 +52,7 @@ Partial Public Class frmCashDetail
             parts(ConstantTable.ReadInt32(11968)) = StringTable2.GetString(19186)
             parts(ConstantTable.ReadInt32(11972)) = periodText
             parts(ConstantTable.ReadInt32(11976)) = StringTable2.GetString(19362)
-            dayCount = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
+            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
             If dayCount < ConstantTable.ReadInt32(11928) Then dayCount = dayCount + ConstantTable.ReadInt32(11932)
             parts(ConstantTable.ReadInt32(11980)) = Formatter.Invoke(Formatter.Invoke(SelfHolder007.Invoke(dayCount), ConstantTable.ReadInt32(11936)), ConstantTable.ReadInt32(11984))
             parts(ConstantTable.ReadInt32(11988)) = StringTable2.GetString(19449)
@@ -71,10 +71,10 @@ Partial Public Class frmCashDetail
             parts(ConstantTable.ReadInt32(12008)) = periodText
             ' This runs the query set just above, and the total is formatted with the number
             ' of decimals read from the settings row.
-            parts(ConstantTable.ReadInt32(12012)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_dataBase, DatabaseModule.SqlText))), decimals)
+            parts(ConstantTable.ReadInt32(12012)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), decimals)
             SlotHolder075.Execute(detailBox, SharedHolder031.Invoke(parts))
         Else
-            SlotHolder075.Execute(txtCashDetail, SharedHolder138.Invoke(titleText, headerText, dayText, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_dataBase, DatabaseModule.SqlText))), decimals)))
+            SlotHolder075.Execute(txtCashDetail, SharedHolder138.Invoke(titleText, headerText, dayText, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), decimals)))
         End If
     End Sub
 
@@ -89,25 +89,25 @@ Partial Public Class frmCashDetail
         Dim headerText As String
         Dim showTotal As Boolean
         Dim titleText, dayText As String
-        Dim table As DataTable = WarehouseHolder2.Execute(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(20095), StringTable2.GetString(20122), StringTable2.GetString(20147), StringTable2.GetString(20170), StringTable2.GetString(20197))
-        titleText = SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12016)), ConstantTable.ReadInt32(12020)))
+        Dim table As DataTable = NumberingFormatReader.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(20095), StringTable2.GetString(20122), StringTable2.GetString(20147), StringTable2.GetString(20170), StringTable2.GetString(20197))
+        titleText = SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12016)), ConstantTable.ReadInt32(12020)))
         headerText = ""
         Dim periodText As String
         Dim totalDays As Integer
         Dim parts As String()
-        If Holder03.Invoke(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12024)), ConstantTable.ReadInt32(12028))) Then headerText = StringTable2.GetString(3428)
+        If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12024)), ConstantTable.ReadInt32(12028))) Then headerText = StringTable2.GetString(3428)
         dayText = ""
-        If Holder03.Invoke(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12032)), ConstantTable.ReadInt32(12036))) Then
-            dayCount = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(12040)))
+        If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12032)), ConstantTable.ReadInt32(12036))) Then
+            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(12040)))
             If dayCount < ConstantTable.ReadInt32(12044) Then dayCount = dayCount + ConstantTable.ReadInt32(12048)
             dayText = Formatter.Invoke(SelfHolder007.Invoke(dayCount), ConstantTable.ReadInt32(12052))
         End If
-        decimals = CByte(Holder23.Invoke(SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12056)), ConstantTable.ReadInt32(12060)))))
-        showTotal = Holder0802.Invoke(SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12064)), ConstantTable.ReadInt32(12068))))
+        decimals = CByte(ValueToDoubleConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12056)), ConstantTable.ReadInt32(12060)))))
+        showTotal = TextToBooleanConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12064)), ConstantTable.ReadInt32(12068))))
         If showTotal Then
             ' This count is worked out even when the day row flag is false, so the total query
             ' always gets a day value, while dayText may still be empty.
-            totalDays = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(12072)))
+            totalDays = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(12072)))
             If totalDays < ConstantTable.ReadInt32(12076) Then totalDays = totalDays + ConstantTable.ReadInt32(12080)
             periodText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ConstantTable.ReadInt32(12084))
             periodText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), periodText), ConstantTable.ReadInt32(12088))
@@ -126,12 +126,12 @@ Partial Public Class frmCashDetail
             parts(ConstantTable.ReadInt32(12128)) = headerText
             parts(ConstantTable.ReadInt32(12132)) = dayText
             parts(ConstantTable.ReadInt32(12136)) = periodText
-            parts(ConstantTable.ReadInt32(12140)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_dataBase, DatabaseModule.SqlText))), decimals)
+            parts(ConstantTable.ReadInt32(12140)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), decimals)
             SlotHolder075.Execute(detailBox, SharedHolder031.Invoke(parts))
         Else
             ' Without the total, the figure query is keyed only by the product code.
             DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(20552), SelfHolder007.Invoke(RecordStore.Product.Code))
-            SlotHolder075.Execute(txtCashDetail, SharedHolder138.Invoke(titleText, headerText, dayText, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_dataBase, DatabaseModule.SqlText))), decimals)))
+            SlotHolder075.Execute(txtCashDetail, SharedHolder138.Invoke(titleText, headerText, dayText, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), decimals)))
         End If
     End Sub
 End Class

@@ -19,15 +19,15 @@ Partial Public Class frmCashDetail
         Try
             Dim parts() As String
             If _hasPendingChanges Then
-                _savedId = Holder077.Invoke(_dataBase, DayHolder.Invoke(StringTable2.GetString(21070), SelfHolder007.Invoke(RecordStore.Defaults.CompanyId)))
+                _savedId = NewPrimaryKeyGetter.Invoke(_dataBase, DayHolder.Invoke(StringTable2.GetString(21070), SelfHolder007.Invoke(RecordStore.Defaults.CompanyId)))
                 codeText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ResourceReader.ReadInt32(12208))), ResourceReader.ReadInt32(12212))
                 DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(18980), SelfHolder007.Invoke(RecordStore.Defaults.CompanyId))
-                settingsTable = WarehouseHolder2.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(19067), StringTable2.GetString(19088), StringTable2.GetString(19107), StringTable2.GetString(19124), StringTable2.GetString(19145))
+                settingsTable = NumberingFormatReader.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(19067), StringTable2.GetString(19088), StringTable2.GetString(19107), StringTable2.GetString(19124), StringTable2.GetString(19145))
                 sequenceText = ""
-                sequenceNo = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(12216)))
+                sequenceNo = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(12216)))
                 If sequenceNo < ResourceReader.ReadInt32(12220) Then sequenceNo = sequenceNo + ResourceReader.ReadInt32(12224)
                 sequenceText = Formatter.Invoke(SelfHolder007.Invoke(sequenceNo), ResourceReader.ReadInt32(12228))
-                exists = Holder0802.Invoke(SelfHolder134.Invoke(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(settingsTable), ResourceReader.ReadInt32(12232)), ResourceReader.ReadInt32(12236))))
+                exists = TextToBooleanConverter.Invoke(SelfHolder134.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(settingsTable), ResourceReader.ReadInt32(12232)), ResourceReader.ReadInt32(12236))))
                 If exists Then
                     parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12240))
                     parts(ResourceReader.ReadInt32(12244)) = StringTable2.GetString(21224)
@@ -35,7 +35,7 @@ Partial Public Class frmCashDetail
                     parts(ResourceReader.ReadInt32(12252)) = StringTable2.GetString(19898)
                     parts(ResourceReader.ReadInt32(12256)) = StringDateHelpers.GetCurrentSecondText()
                     parts(ResourceReader.ReadInt32(12260)) = StringTable2.GetString(21394)
-                    detailId = Holder077.Invoke(_dataBase, SharedHolder031.Invoke(parts))
+                    detailId = NewPrimaryKeyGetter.Invoke(_dataBase, SharedHolder031.Invoke(parts))
                 Else
                     codeText = StringTable2.GetString(19181)
                     parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12264))
@@ -44,7 +44,7 @@ Partial Public Class frmCashDetail
                     parts(ResourceReader.ReadInt32(12276)) = StringTable2.GetString(19898)
                     parts(ResourceReader.ReadInt32(12280)) = StringDateHelpers.GetCurrentSecondText()
                     parts(ResourceReader.ReadInt32(12284)) = StringTable2.GetString(21394)
-                    detailId = Holder077.Invoke(_dataBase, SharedHolder031.Invoke(parts))
+                    detailId = NewPrimaryKeyGetter.Invoke(_dataBase, SharedHolder031.Invoke(parts))
                 End If
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12288))
                 parts(ResourceReader.ReadInt32(12292)) = StringTable2.GetString(21399)
@@ -72,9 +72,9 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12380)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12384)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtCashOut)))
                 parts(ResourceReader.ReadInt32(12388)) = StringTable2.GetString(22544)
-                parts(ResourceReader.ReadInt32(12392)) = InstanceHolder048.Invoke(GetFlagFromDataBase())
+                parts(ResourceReader.ReadInt32(12392)) = FlagTextConverter.Invoke(GetFlagFromDataBase())
                 parts(ResourceReader.ReadInt32(12396)) = StringTable2.GetString(22544)
-                parts(ResourceReader.ReadInt32(12400)) = SelfHolder007.Invoke(Holder48.Invoke(Holder045.Invoke(txtCount)))
+                parts(ResourceReader.ReadInt32(12400)) = SelfHolder007.Invoke(TextToIntegerConverter.Invoke(Holder045.Invoke(txtCount)))
                 parts(ResourceReader.ReadInt32(12404)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12408)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtClosingCash)))
                 parts(ResourceReader.ReadInt32(12412)) = StringTable2.GetString(22544)
@@ -90,7 +90,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12456)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12460)) = SlotHolder026.Invoke(InstanceHolder115.Invoke(dtpEntryDate), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12464)) = StringTable2.GetString(22553)
-                parts(ResourceReader.ReadInt32(12468)) = InstanceHolder048.Invoke(GetCheckBoxFlag(chkStatus))
+                parts(ResourceReader.ReadInt32(12468)) = FlagTextConverter.Invoke(GetCheckBoxFlag(chkStatus))
                 parts(ResourceReader.ReadInt32(12472)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12476)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtRemarks)), "'", "''")
                 parts(ResourceReader.ReadInt32(12480)) = StringTable2.GetString(22639)
@@ -100,9 +100,9 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12496)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12500)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtNote2)), "'", "''")
                 parts(ResourceReader.ReadInt32(12504)) = StringTable2.GetString(22683)
-                parts(ResourceReader.ReadInt32(12508)) = SharedHolder029.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+                parts(ResourceReader.ReadInt32(12508)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12512)) = StringTable2.GetString(22676)
-                parts(ResourceReader.ReadInt32(12516)) = SharedHolder029.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+                parts(ResourceReader.ReadInt32(12516)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12520)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12524)) = SelfHolder007.Invoke(RecordStore.Flags.UserId)
                 parts(ResourceReader.ReadInt32(12528)) = StringTable2.GetString(22676)
@@ -127,9 +127,9 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12592)) = StringTable2.GetString(23038)
                 parts(ResourceReader.ReadInt32(12596)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtCashOut)))
                 parts(ResourceReader.ReadInt32(12600)) = StringTable2.GetString(23071)
-                parts(ResourceReader.ReadInt32(12604)) = InstanceHolder048.Invoke(GetFlagFromDataBase())
+                parts(ResourceReader.ReadInt32(12604)) = FlagTextConverter.Invoke(GetFlagFromDataBase())
                 parts(ResourceReader.ReadInt32(12608)) = StringTable2.GetString(23112)
-                parts(ResourceReader.ReadInt32(12612)) = SelfHolder007.Invoke(Holder48.Invoke(Holder045.Invoke(txtCount)))
+                parts(ResourceReader.ReadInt32(12612)) = SelfHolder007.Invoke(TextToIntegerConverter.Invoke(Holder045.Invoke(txtCount)))
                 parts(ResourceReader.ReadInt32(12616)) = StringTable2.GetString(23159)
                 parts(ResourceReader.ReadInt32(12620)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtClosingCash)))
                 parts(ResourceReader.ReadInt32(12624)) = StringTable2.GetString(23206)
@@ -145,7 +145,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12668)) = StringTable2.GetString(23465)
                 parts(ResourceReader.ReadInt32(12672)) = SlotHolder026.Invoke(InstanceHolder115.Invoke(dtpEntryDate), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12676)) = StringTable2.GetString(23496)
-                parts(ResourceReader.ReadInt32(12680)) = InstanceHolder048.Invoke(GetCheckBoxFlag(chkStatus))
+                parts(ResourceReader.ReadInt32(12680)) = FlagTextConverter.Invoke(GetCheckBoxFlag(chkStatus))
                 parts(ResourceReader.ReadInt32(12684)) = StringTable2.GetString(23573)
                 parts(ResourceReader.ReadInt32(12688)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtRemarks)), "'", "''")
                 parts(ResourceReader.ReadInt32(12692)) = StringTable2.GetString(23602)
@@ -155,7 +155,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12708)) = StringTable2.GetString(23783)
                 parts(ResourceReader.ReadInt32(12712)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtNote2)), "'", "''")
                 parts(ResourceReader.ReadInt32(12716)) = StringTable2.GetString(23820)
-                parts(ResourceReader.ReadInt32(12720)) = SharedHolder029.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+                parts(ResourceReader.ReadInt32(12720)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12724)) = StringTable2.GetString(24034)
                 parts(ResourceReader.ReadInt32(12728)) = SelfHolder007.Invoke(RecordStore.Flags.UserId)
                 parts(ResourceReader.ReadInt32(12732)) = StringTable2.GetString(24069)
@@ -170,14 +170,14 @@ Partial Public Class frmCashDetail
             If If(DatabaseModule.IsDataLoaded, 1, 0) = ResourceReader.ReadInt32(12752) Then
                 selectQuery = DayHolder.Invoke(StringTable2.GetString(24147), SlotHolder009.Invoke(_savedId))
                 command = PlanHolder.Invoke()
-                Holder49.Invoke(command, DatabaseModule.Connection)
+                CommandConnectionSetter.Invoke(command, DatabaseModule.Connection)
                 StatusBarHolder.Invoke(command, selectQuery)
-                DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(command)
+                DatabaseModule.Reader = CommandReaderExecutor.Invoke(command)
                 found = ResourceReader.ReadInt32(12756) <> 0
-                Do While InstanceHolder109.Invoke(DatabaseModule.Reader)
-                    rowId = Holder23.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248))))
+                Do While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
+                    rowId = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248))))
                     For rowIndex = ResourceReader.ReadInt32(12760) To KestrelHolder.GetLimit(grdDetails) - ResourceReader.ReadInt32(12764) Step ResourceReader.ReadInt32(12784)
-                        If OpalHolder.Invoke(Holder23.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), rowIndex)), ResourceReader.ReadInt32(12768))), ResourceReader.ReadInt32(12772) <> 0) Then
+                        If OpalHolder.Invoke(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), rowIndex)), ResourceReader.ReadInt32(12768))), ResourceReader.ReadInt32(12772) <> 0) Then
                             found = ResourceReader.ReadInt32(12776) <> 0
                             Exit For
                         End If
@@ -188,7 +188,7 @@ Partial Public Class frmCashDetail
                         parts(ResourceReader.ReadInt32(12796)) = StringTable2.GetString(24267)
                         parts(ResourceReader.ReadInt32(12800)) = StaffRoster.Invoke(DoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
                         parts(ResourceReader.ReadInt32(12804)) = StringTable2.GetString(24358)
-                        parts(ResourceReader.ReadInt32(12808)) = SlotHolder009.Invoke(Holder23.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
+                        parts(ResourceReader.ReadInt32(12808)) = SlotHolder009.Invoke(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                         parts(ResourceReader.ReadInt32(12812)) = ""
                         DatabaseModule.SqlText = SharedHolder031.Invoke(parts)
                         ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
@@ -233,7 +233,7 @@ Partial Public Class frmCashDetail
             For updateIndex = ResourceReader.ReadInt32(12856) To KestrelHolder.GetLimit(grdDetails) - ResourceReader.ReadInt32(12860) Step ResourceReader.ReadInt32(12904)
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12864))
                 parts(ResourceReader.ReadInt32(12868)) = StringTable2.GetString(24777)
-                parts(ResourceReader.ReadInt32(12872)) = StaffRoster.Invoke(SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12876)))) - (SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12880)))) - SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12884))))))
+                parts(ResourceReader.ReadInt32(12872)) = StaffRoster.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12876)))) - (ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12880)))) - ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12884))))))
                 parts(ResourceReader.ReadInt32(12888)) = StringTable2.GetString(24358)
                 parts(ResourceReader.ReadInt32(12892)) = SlotHolder009.Invoke(ExpiryMonitor.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12896)))))
                 parts(ResourceReader.ReadInt32(12900)) = ""
@@ -249,7 +249,7 @@ Partial Public Class frmCashDetail
             ValueAssigner.Invoke(txtDescription, "")
         Catch ex As Exception
             If DatabaseModule.Reader IsNot Nothing AndAlso Not DatabaseModule.Reader.IsClosed Then ReaderCloser.Invoke(DatabaseModule.Reader)
-            SelfHolder112.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(12916), MessageBoxButtons), CType(ResourceReader.ReadInt32(12920), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(12916), MessageBoxButtons), CType(ResourceReader.ReadInt32(12920), MessageBoxIcon))
         End Try
     End Sub
 End Class

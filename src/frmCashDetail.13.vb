@@ -15,9 +15,9 @@ Partial Public Class frmCashDetail
 
     End Function
     Private Function FindCashDetailId(ByVal ak As Integer) As Integer
-        ' VB's Or does not short-circuit, so SelfHolder141 is called even when ak already matches.
+        ' VB's Or does not short-circuit, so IsNothingChecker is called even when ak already matches.
         ' When either test holds, a stored number is returned and no query is made.
-        If ak = DoubleConverter.InvokeShared("") Or SelfHolder141.InvokeShared(ak) Then
+        If ak = DoubleConverter.InvokeShared("") Or IsNothingChecker.Invoke(ak) Then
             Return ResourceReader.ReadInt32(12932)
         Else
             ' The query result goes through CInt, so a value that cannot be converted raises an
@@ -38,14 +38,14 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub HandleCheckedChanged(sender As Object, e As EventArgs) Handles optBankTransaction.CheckedChanged
-        If BatchHolder2.Invoke(optBankTransaction) Then
+        If CheckedStateReader.Invoke(optBankTransaction) Then
             ' Each branch sets the same two grid columns, and each column's flag comes from its
             ' own stored value, four in total.
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(18470)), ResourceReader.ReadInt32(12944) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(17147)), ResourceReader.ReadInt32(12948) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(18470)), ResourceReader.ReadInt32(12944) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(17147)), ResourceReader.ReadInt32(12948) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(18470)), ResourceReader.ReadInt32(12952) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(17147)), ResourceReader.ReadInt32(12956) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(18470)), ResourceReader.ReadInt32(12952) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(17147)), ResourceReader.ReadInt32(12956) <> 0)
         End If
         ' The totals are recalculated after either branch, so switching between bank and cash
         ' always refreshes them.
@@ -56,7 +56,7 @@ Partial Public Class frmCashDetail
         ' This key test repeats in the Quantity, Rate, Discount, Tax and Description handlers,
         ' each with its own stored key code and flags. On a match the key gets one flag and
         ' SlotHolder130 is called. Any other key gets a different flag.
-        If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12960) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12960) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(12964) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
@@ -65,7 +65,7 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub HandleQuantityKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQuantity.KeyPress
-        If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12972) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12972) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(12976) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
@@ -74,7 +74,7 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub HandleRateKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRate.KeyPress
-        If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12984) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12984) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(12988) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
@@ -83,7 +83,7 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub HandleDiscountKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDiscount.KeyPress
-        If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12996) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12996) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(13000) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
@@ -92,7 +92,7 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub HandleTaxKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVatPercent.KeyPress
-        If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13008) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13008) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(13012) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
@@ -112,25 +112,25 @@ Partial Public Class frmCashDetail
     Private Sub HandleValueKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRateNew.KeyPress
         ' The key code is read once into condition, and that same variable is then reused for two
         ' unrelated tests, so its meaning changes partway through the method.
-        Dim condition As Boolean = InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13036)
+        Dim condition As Boolean = KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13036)
         If condition Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(13040) <> 0)
             condition = SlotHolder106.InvokeShared(Holder045.Invoke(txtRateNew), "", ResourceReader.ReadInt32(13044) <> 0) = ResourceReader.ReadInt32(13048) Or ReportExporter.Invoke(Holder045.Invoke(txtRateNew)) = ResourceReader.ReadInt32(13052)
             If condition Then SlotHolder075.Invoke(txtRateNew, SelfHolder007.InvokeShared(ResourceReader.ReadInt32(13056)))
             ' This rewrite of txtRateNew runs on every match, whether or not the reset on the line
             ' above fired.
-            SlotHolder075.Invoke(txtRateNew, SelfHolder048.InvokeShared(SlotHolder037.InvokeShared(Holder045.Invoke(txtRateNew))))
+            SlotHolder075.Invoke(txtRateNew, ByteToTextConverter.Invoke(ByteParser.Invoke(Holder045.Invoke(txtRateNew))))
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
             ' The If(...,1,0) turns the txtDecimals comparison into 0 or 1, and that number is
             ' then compared with a stored value.
             condition = If(ReceiptHolder.Invoke(txtDecimals) > ResourceReader.ReadInt32(13060), 1, 0) = ResourceReader.ReadInt32(13064)
             If condition Then
-                LoginValidator.Invoke(e, StringDateHelpers.IsSignedDigitCode(InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e))))
+                LoginValidator.Invoke(e, StringDateHelpers.IsSignedDigitCode(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
             Else
                 ' Unlike IsSignedDigitCode, this check also gets the current txtRateNew text, so
                 ' whether a key is accepted can depend on what has already been typed.
-                LoginValidator.Invoke(e, StringDateHelpers.IsDelimitedMatch(InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)), Holder045.Invoke(txtRateNew)))
+                LoginValidator.Invoke(e, StringDateHelpers.IsDelimitedMatch(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)), Holder045.Invoke(txtRateNew)))
             End If
         End If
     End Sub
@@ -140,15 +140,15 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub HandleDescriptionKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDescription.KeyPress
-        If InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13068) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13068) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(13072) <> 0)
             ' The quantity text is rewritten before CalculateCashDetail runs, so the recalculation
             ' comes after the rewrite and not before it.
-            SlotHolder075.Invoke(txtQuantity, SelfHolder048.InvokeShared(SlotHolder037.InvokeShared(Holder045.Invoke(txtQuantity))))
+            SlotHolder075.Invoke(txtQuantity, ByteToTextConverter.Invoke(ByteParser.Invoke(Holder045.Invoke(txtQuantity))))
             CalculateCashDetail()
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsSignedDigitCode(InstanceHolder036.InvokeShared(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsSignedDigitCode(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -170,9 +170,9 @@ Partial Public Class frmCashDetail
 
     Private Sub HandleAddClick2(sender As Object, e As EventArgs) Handles chkDetail.CheckedChanged
         If BoolConverter.Invoke(chkDetail) Then
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13116) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13116) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13120) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13120) <> 0)
         End If
         CalculateCashDetail()
     End Sub

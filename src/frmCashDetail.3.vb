@@ -24,45 +24,45 @@ Partial Class frmCashDetail
 
         ' Stored Int32 flags become Booleans through "<> 0", so any nonzero value counts as True.
         LedgerPosting.Run(grid, ResourceReader.ReadInt32(10384) <> 0)
-        Holder024.Run(grid, ResourceReader.ReadInt32(10388) <> 0)
-        ProtectedSelfHolder144.Run(grid, ResourceReader.ReadInt32(10392) <> 0)
+        AllowUserToDeleteRowsSetter.Invoke(grid, ResourceReader.ReadInt32(10388) <> 0)
+        AllowUserToResizeRowsSetter.Invoke(grid, ResourceReader.ReadInt32(10392) <> 0)
         CheckHandler.Run(grid, ResourceReader.ReadInt32(10396) <> 0)
         YellowthroatHolder.Run(grid, ResourceReader.ReadInt32(10400) <> 0)
         ' CType from Integer to an Enum does not check the value against the defined members, so
         ' an undefined stored number passes through unchanged.
-        InstanceHolder019.Run(grid, CType(ResourceReader.ReadInt32(10404), DataGridViewSelectionMode))
-        Holder0342.Run(grid, ResourceReader.ReadInt32(10408) <> 0)
-        InstanceHolder006.Run(grid, SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(10412)))
-        AgingHolder.Run(Holder0942.Run(grid), ResourceReader.ReadInt32(10416))
-        SlotHolder110.Run(Holder0942.Run(grid), ResourceReader.ReadInt32(10420))
-        ProtectedSelfHolder119.Run(grid, ResourceReader.ReadInt32(10424))
+        GridSelectionModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(10404), DataGridViewSelectionMode))
+        DataGridViewMultiSelectSetter.Invoke(grid, ResourceReader.ReadInt32(10408) <> 0)
+        GridFontSetter.Invoke(grid, SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(10412)))
+        AgingHolder.Run(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(10416))
+        RowMinimumHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(10420))
+        ColumnHeadersHeightSetter.Invoke(grid, ResourceReader.ReadInt32(10424))
         IbexHolder.Run(grid, CType(ResourceReader.ReadInt32(10428), DataGridViewColumnHeadersHeightSizeMode))
-        Holder20.Run(grid, CType(ResourceReader.ReadInt32(10432), DataGridViewAutoSizeColumnsMode))
-        SlotHolder089.Run(grid)
-        Support.SummaryPanel.Run(ShipmentHolder.Run(grid), SelfHolder082.Create())
+        AutoSizeColumnsModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(10432), DataGridViewAutoSizeColumnsMode))
+        ColumnAutoResizer.Invoke(grid)
+        Support.SummaryPanel.Run(ShipmentHolder.Run(grid), SelectionColorGetter.Create())
         Dim headerStyle As DataGridViewCellStyle = ShiftReports.Run(grid)
-        Support.SummaryPanel.Run(headerStyle, SlotHolder108.Create())
+        Support.SummaryPanel.Run(headerStyle, HighlightColorGetter.Create())
         ShippingRates.Run(headerStyle, GiftWrapOptions.Create())
         OnyxHolder.Run(headerStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(10436), CType(ResourceReader.ReadInt32(10440), FontStyle)))
-        Holder1272.Run(SlotHolder011.Run(grid), Color.Empty)
+        CellStyleBackColorSetter.Invoke(RowsDefaultCellStyleGetter.Invoke(grid), Color.Empty)
 
-        ' Each factory result goes into a variable of a fixed type. SlotHolder105 feeds the text
-        ' columns, Holder129 the double-input columns, InstanceHolder137 the integer column and
+        ' Each factory result goes into a variable of a fixed type. TextBoxColumnFactory feeds the text
+        ' columns, DoubleInputColumnFactory the double-input columns, IntegerInputColumnFactory the integer column and
         ' ToolbarState the button column.
-        column1 = SlotHolder105.Create()
-        column2 = SlotHolder105.Create()
-        column3 = SlotHolder105.Create()
-        column4 = Holder129.Create()
-        column5 = Holder129.Create()
-        column6 = SlotHolder105.Create()
-        column7 = Holder129.Create()
-        column8 = InstanceHolder137.Create()
-        column9 = Holder129.Create()
+        column1 = TextBoxColumnFactory.Create()
+        column2 = TextBoxColumnFactory.Create()
+        column3 = TextBoxColumnFactory.Create()
+        column4 = DoubleInputColumnFactory.Create()
+        column5 = DoubleInputColumnFactory.Create()
+        column6 = TextBoxColumnFactory.Create()
+        column7 = DoubleInputColumnFactory.Create()
+        column8 = IntegerInputColumnFactory.Create()
+        column9 = DoubleInputColumnFactory.Create()
         column10 = ToolbarState.Create()
-        column11 = Holder129.Create()
-        column12 = Holder129.Create()
-        column13 = Holder129.Create()
-        column14 = SlotHolder105.Create()
+        column11 = DoubleInputColumnFactory.Create()
+        column12 = DoubleInputColumnFactory.Create()
+        column13 = DoubleInputColumnFactory.Create()
+        column14 = TextBoxColumnFactory.Create()
 
         Dim columns As DataGridViewColumnCollection = EquipmentHolder.Run(Me.dgv)
         ' The array length and every slot index are stored values, so column order follows the
@@ -86,95 +86,95 @@ Partial Class frmCashDetail
         newColumns(ResourceReader.ReadInt32(10500)) = column14
         ' All fourteen columns go to the grid in this one call, and every per-column setting below
         ' runs afterwards on columns already added.
-        Holder0332.Run(columns, newColumns)
+        ColumnRangeAdder.Run(columns, newColumns)
 
-        SlotHolder076.Run(column1, StringTable2.GetString(8966))
+        ColumnNameSetter.Invoke(column1, StringTable2.GetString(8966))
         ' Column1 passes string 8966 to both calls. Every other column uses two different string
         ' entries.
         TillCounts.Run(column1, StringTable2.GetString(8966))
         MilestoneHolder.Run(column1, ResourceReader.ReadInt32(10504) <> 0)
 
-        SlotHolder076.Run(column2, StringTable2.GetString(8985))
+        ColumnNameSetter.Invoke(column2, StringTable2.GetString(8985))
         TillCounts.Run(column2, StringTable2.GetString(9336))
         OpeningBalance.Run(column2, ResourceReader.ReadInt32(10508) <> 0)
 
-        SlotHolder076.Run(column3, StringTable2.GetString(9004))
+        ColumnNameSetter.Invoke(column3, StringTable2.GetString(9004))
         TillCounts.Run(column3, StringTable2.GetString(9357))
         OpeningBalance.Run(column3, ResourceReader.ReadInt32(10512) <> 0)
-        Holder078.Run(MarginSetting.Run(column3), CType(ResourceReader.ReadInt32(10516), DataGridViewTriState))
+        CellStyleWrapModeSetter.Invoke(MarginSetting.Run(column3), CType(ResourceReader.ReadInt32(10516), DataGridViewTriState))
 
-        SlotHolder076.Run(column4, StringTable2.GetString(9027))
+        ColumnNameSetter.Invoke(column4, StringTable2.GetString(9027))
         TillCounts.Run(column4, StringTable2.GetString(18552))
         ' Each numeric column gets two alignment values from separate slots: one through the
-        ' RefundQueue and ProtectedSelfHolder066 chain, one through MarginSetting.
-        InstanceHolder044.Run(ProtectedSelfHolder066.Run(RefundQueue.Run(column4)), CType(ResourceReader.ReadInt32(10520), DataGridViewContentAlignment))
-        InstanceHolder044.Run(MarginSetting.Run(column4), CType(ResourceReader.ReadInt32(10524), DataGridViewContentAlignment))
+        ' RefundQueue and HeaderCellStyleGetter chain, one through MarginSetting.
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Run(column4)), CType(ResourceReader.ReadInt32(10520), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(MarginSetting.Run(column4), CType(ResourceReader.ReadInt32(10524), DataGridViewContentAlignment))
         ' These two Double values come from 8-byte slots. The next read therefore starts 8 past
         ' each one.
         ButtonGroup.Run(column4, ResourceReader.ReadDouble(10528))
         DoubleDefaultSetter.Run(column4, ResourceReader.ReadDouble(10536))
 
-        SlotHolder076.Run(column5, StringTable2.GetString(18436))
+        ColumnNameSetter.Invoke(column5, StringTable2.GetString(18436))
         TillCounts.Run(column5, StringTable2.GetString(18567))
-        InstanceHolder044.Run(ProtectedSelfHolder066.Run(RefundQueue.Run(column5)), CType(ResourceReader.ReadInt32(10544), DataGridViewContentAlignment))
-        InstanceHolder044.Run(MarginSetting.Run(column5), CType(ResourceReader.ReadInt32(10548), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Run(column5)), CType(ResourceReader.ReadInt32(10544), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(MarginSetting.Run(column5), CType(ResourceReader.ReadInt32(10548), DataGridViewContentAlignment))
         ButtonGroup.Run(column5, ResourceReader.ReadDouble(10552))
         DoubleDefaultSetter.Run(column5, ResourceReader.ReadDouble(10560))
 
-        SlotHolder076.Run(column6, StringTable2.GetString(18453))
+        ColumnNameSetter.Invoke(column6, StringTable2.GetString(18453))
         TillCounts.Run(column6, StringTable2.GetString(18578))
-        InstanceHolder044.Run(ProtectedSelfHolder066.Run(RefundQueue.Run(column6)), CType(ResourceReader.ReadInt32(10568), DataGridViewContentAlignment))
-        InstanceHolder044.Run(MarginSetting.Run(column6), CType(ResourceReader.ReadInt32(10572), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Run(column6)), CType(ResourceReader.ReadInt32(10568), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(MarginSetting.Run(column6), CType(ResourceReader.ReadInt32(10572), DataGridViewContentAlignment))
         OpeningBalance.Run(column6, ResourceReader.ReadInt32(10576) <> 0)
 
-        SlotHolder076.Run(column7, StringTable2.GetString(18470))
+        ColumnNameSetter.Invoke(column7, StringTable2.GetString(18470))
         TillCounts.Run(column7, StringTable2.GetString(12001))
-        InstanceHolder044.Run(ProtectedSelfHolder066.Run(RefundQueue.Run(column7)), CType(ResourceReader.ReadInt32(10580), DataGridViewContentAlignment))
-        InstanceHolder044.Run(MarginSetting.Run(column7), CType(ResourceReader.ReadInt32(10584), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Run(column7)), CType(ResourceReader.ReadInt32(10580), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(MarginSetting.Run(column7), CType(ResourceReader.ReadInt32(10584), DataGridViewContentAlignment))
         MilestoneHolder.Run(column7, ResourceReader.ReadInt32(10588) <> 0)
         OpeningBalance.Run(column7, ResourceReader.ReadInt32(10592) <> 0)
         ButtonGroup.Run(column7, ResourceReader.ReadDouble(10596))
         DoubleDefaultSetter.Run(column7, ResourceReader.ReadDouble(10604))
 
-        SlotHolder076.Run(column8, StringTable2.GetString(17147))
+        ColumnNameSetter.Invoke(column8, StringTable2.GetString(17147))
         TillCounts.Run(column8, StringTable2.GetString(11949))
-        InstanceHolder044.Run(ProtectedSelfHolder066.Run(RefundQueue.Run(column8)), CType(ResourceReader.ReadInt32(10612), DataGridViewContentAlignment))
-        InstanceHolder044.Run(MarginSetting.Run(column8), CType(ResourceReader.ReadInt32(10616), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Run(column8)), CType(ResourceReader.ReadInt32(10612), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(MarginSetting.Run(column8), CType(ResourceReader.ReadInt32(10616), DataGridViewContentAlignment))
         MilestoneHolder.Run(column8, ResourceReader.ReadInt32(10620) <> 0)
         OpeningBalance.Run(column8, ResourceReader.ReadInt32(10624) <> 0)
         ' Only the integer column takes these three extra Int32 values.
-        Holder040.Run(column8, ResourceReader.ReadInt32(10628))
+        IntegerColumnMinValueSetter.Invoke(column8, ResourceReader.ReadInt32(10628))
         LocaleSettings.Run(column8, ResourceReader.ReadInt32(10632))
         ExchangeRateHolder.Run(column8, ResourceReader.ReadInt32(10636))
 
-        SlotHolder076.Run(column9, StringTable2.GetString(18595))
+        ColumnNameSetter.Invoke(column9, StringTable2.GetString(18595))
         TillCounts.Run(column9, StringTable2.GetString(13209))
-        InstanceHolder044.Run(ProtectedSelfHolder066.Run(RefundQueue.Run(column9)), CType(ResourceReader.ReadInt32(10640), DataGridViewContentAlignment))
-        InstanceHolder044.Run(MarginSetting.Run(column9), CType(ResourceReader.ReadInt32(10644), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Run(column9)), CType(ResourceReader.ReadInt32(10640), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(MarginSetting.Run(column9), CType(ResourceReader.ReadInt32(10644), DataGridViewContentAlignment))
         OpeningBalance.Run(column9, ResourceReader.ReadInt32(10648) <> 0)
 
         ' Column10 takes a literal string here instead of a StringTable2 entry, and its
-        ' SlotHolder076 call comes after the Holder001 text instead of first.
+        ' ColumnNameSetter call comes after the ButtonColumnTextSetter text instead of first.
         TillCounts.Run(column10, "")
-        Holder001.Run(column10, StringTable2.GetString(18616))
-        SlotHolder076.Run(column10, StringTable2.GetString(9452))
-        SlotHolder129.Run(column10, ResourceReader.ReadInt32(10652) <> 0)
-        Holder106.Run(column10, ResourceReader.ReadInt32(10656))
+        ButtonColumnTextSetter.Invoke(column10, StringTable2.GetString(18616))
+        ColumnNameSetter.Invoke(column10, StringTable2.GetString(9452))
+        ButtonColumnTextUsageSetter.Invoke(column10, ResourceReader.ReadInt32(10652) <> 0)
+        ColumnWidthSetter.Invoke(column10, ResourceReader.ReadInt32(10656))
         OpeningBalance.Run(column10, ResourceReader.ReadInt32(10660) <> 0)
 
-        SlotHolder076.Run(column11, StringTable2.GetString(18627))
+        ColumnNameSetter.Invoke(column11, StringTable2.GetString(18627))
         TillCounts.Run(column11, StringTable2.GetString(18640))
         MilestoneHolder.Run(column11, ResourceReader.ReadInt32(10664) <> 0)
 
-        SlotHolder076.Run(column12, StringTable2.GetString(18665))
+        ColumnNameSetter.Invoke(column12, StringTable2.GetString(18665))
         TillCounts.Run(column12, StringTable2.GetString(18678))
         MilestoneHolder.Run(column12, ResourceReader.ReadInt32(10668) <> 0)
 
-        SlotHolder076.Run(column13, StringTable2.GetString(18510))
+        ColumnNameSetter.Invoke(column13, StringTable2.GetString(18510))
         TillCounts.Run(column13, StringTable2.GetString(18699))
         MilestoneHolder.Run(column13, ResourceReader.ReadInt32(10672) <> 0)
 
-        SlotHolder076.Run(column14, StringTable2.GetString(18529))
+        ColumnNameSetter.Invoke(column14, StringTable2.GetString(18529))
         TillCounts.Run(column14, StringTable2.GetString(18720))
         OpeningBalance.Run(column14, ResourceReader.ReadInt32(10676) <> 0)
         MilestoneHolder.Run(column14, ResourceReader.ReadInt32(10680) <> 0)

@@ -22,19 +22,19 @@ Partial Public Class frmCashDetail
 
         While rowIndex <= lastRow
 
-            lineAmount = Support.SharedHolder124.Call(Support.StockTransfers.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10920))), Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10924)))))
+            lineAmount = Support.ObjectToDoubleConverter.Invoke(Support.StockTransfers.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10920))), Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10924)))))
             totalAmount += lineAmount
 
-            If Support.BatchHolder2.Invoke(chkOption) Then
-                Support.ProtectedSelfHolder146.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10928)), Support.BudgetHolder2.Call(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10932)))))
-                totalBase += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10936))))
-                totalTax += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10940))))
+            If Support.CheckedStateReader.Invoke(chkOption) Then
+                Support.CellValueSetter.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10928)), Support.ValueSubtractor.Invoke(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10932)))))
+                totalBase += Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10936))))
+                totalTax += Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10940))))
             Else
-                deduction = Support.SharedHolder124.Call(Support.SelfHolder077.Call(Support.StockTransfers.Call(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10944)))), Support.ConstantTable.ReadInt32(10948)))
+                deduction = Support.ObjectToDoubleConverter.Invoke(Support.ObjectDivider.Invoke(Support.StockTransfers.Call(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10944)))), Support.ConstantTable.ReadInt32(10948)))
                 ' The line's own cell gets its amount minus its deduction, before the base cell is
                 ' read on the next line.
-                Support.ProtectedSelfHolder146.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10952)), lineAmount - deduction)
-                totalBase += Support.SharedHolder124.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10956))))
+                Support.CellValueSetter.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10952)), lineAmount - deduction)
+                totalBase += Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10956))))
                 totalDeduction += deduction
             End If
 
@@ -48,7 +48,7 @@ Partial Public Class frmCashDetail
 
         Support.SlotHolder075.Invoke(txtTotalAmount, Support.SlotHolder026.Call(totalAmount, Support.StringTable2.GetString(9062)))
 
-        If Support.BatchHolder2.Invoke(chkOption) Then
+        If Support.CheckedStateReader.Invoke(chkOption) Then
             Support.SlotHolder075.Invoke(txtTotalDeduction, Support.SlotHolder026.Call(totalTax, Support.StringTable2.GetString(9062)))
         Else
             Support.SlotHolder075.Invoke(txtTotalDeduction, Support.SlotHolder026.Call(totalDeduction, Support.StringTable2.GetString(9062)))
@@ -58,7 +58,7 @@ Partial Public Class frmCashDetail
             Support.SlotHolder075.Invoke(txtRate, Support.SelfHolder007.Call(Support.ConstantTable.ReadInt32(10980)))
         End If
 
-        Support.SlotHolder075.Invoke(txtRateAmount, Support.SlotHolder026.Call(totalBase * Support.Holder23.Call(Support.Holder045.Invoke(txtRate)) / Support.ConstantTable.ReadDouble(10984), Support.StringTable2.GetString(9062)))
+        Support.SlotHolder075.Invoke(txtRateAmount, Support.SlotHolder026.Call(totalBase * Support.ValueToDoubleConverter.Invoke(Support.Holder045.Invoke(txtRate)) / Support.ConstantTable.ReadDouble(10984), Support.StringTable2.GetString(9062)))
 
         ' Any mode other than 0 to 3 leaves txtAdjustment, txtNetAmount and lblNetAmount as they
         ' were.

@@ -38,7 +38,7 @@ Partial Public Class frmCashDetail
         ' The starting value given to iLoop above is always replaced by this loop's own start
         ' value.
         For iLoop = ResourceReader.ReadInt32(11232) To RoundingHolder.Invoke(Holder41.Invoke(dgvItems)) - ResourceReader.ReadInt32(11236) Step ResourceReader.ReadInt32(11280)
-            dOriginalAmount = SharedHolder124.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11240))),
+            dOriginalAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11240))),
                                                                                                                    CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11244)))))
             ' Gross is summed before any discount, so it stays the undiscounted total whichever
             ' discount mode is active.
@@ -47,22 +47,22 @@ Partial Public Class frmCashDetail
             ' The checkbox is re-read for every row. The later choice of which discount total to
             ' display uses the same checkbox, so both must agree, or the shown discount will not
             ' match what was summed.
-            bFlag = BatchHolder2.Invoke(chkItemDiscount)
+            bFlag = CheckedStateReader.Invoke(chkItemDiscount)
             If bFlag Then
                 ' With per-item discounts on, a cell is rewritten from the original amount and
                 ' another cell. Net payable and the item discount total are then taken from cells
                 ' rather than recomputed here.
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11248)),
-                                                                         BudgetHolder2.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11252)))))
-                dNetPayableAmount += SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11256))))
-                dItemDiscountTotal += SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11260))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11248)),
+                                                                         ValueSubtractor.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11252)))))
+                dNetPayableAmount += ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11256))))
+                dItemDiscountTotal += ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11260))))
             Else
                 ' Without per-item discounts, the discount is derived from the original amount and
                 ' a row cell. The line amount cell is set to the original amount minus that
                 ' discount.
-                dDiscountAmount = SharedHolder124.Invoke(SelfHolder077.Invoke(StockTransfers.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11264)))), ResourceReader.ReadInt32(11268)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11272)), dOriginalAmount - dDiscountAmount)
-                dNetPayableAmount += SharedHolder124.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11276))))
+                dDiscountAmount = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(StockTransfers.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11264)))), ResourceReader.ReadInt32(11268)))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11272)), dOriginalAmount - dDiscountAmount)
+                dNetPayableAmount += ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11276))))
                 ' Only this branch adds to dDiscountTotal. The other branch adds to
                 ' dItemDiscountTotal, so exactly one of them grows on each pass.
                 dDiscountTotal += dDiscountAmount
@@ -71,7 +71,7 @@ Partial Public Class frmCashDetail
 
         SlotHolder075.Invoke(txtGrossAmount, SlotHolder026.Invoke(dGrossTotal, StringTable2.GetString(9062)))
 
-        bFlag = BatchHolder2.Invoke(chkItemDiscount)
+        bFlag = CheckedStateReader.Invoke(chkItemDiscount)
         If bFlag Then
             SlotHolder075.Invoke(txtDiscountAmount, SlotHolder026.Invoke(dItemDiscountTotal, StringTable2.GetString(9062)))
         Else
@@ -87,7 +87,7 @@ Partial Public Class frmCashDetail
 
         ' The cash discount applies to dNetPayableAmount, the sum after line discounts, not to the
         ' gross.
-        SlotHolder075.Invoke(txtCashDiscountAmount, SlotHolder026.Invoke(dNetPayableAmount * Holder23.Invoke(Holder045.Invoke(txtCashDiscountPercent)) / ResourceReader.ReadDouble(11300), StringTable2.GetString(9062)))
+        SlotHolder075.Invoke(txtCashDiscountAmount, SlotHolder026.Invoke(dNetPayableAmount * ValueToDoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountPercent)) / ResourceReader.ReadDouble(11300), StringTable2.GetString(9062)))
 
         Select Case ReceiptHolder.Invoke(cmbVatType)
             Case 0

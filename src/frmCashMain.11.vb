@@ -26,45 +26,45 @@ Partial Public Class frmCashMain
         Dim parts As String()
         If PanelRegistry.Invoke(CashGridView) = ResourceReader.ReadInt32(16332) Then Exit Sub
         If AppFlags.IsQuietMode Then
-            SelfHolder112.Apply(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(16336), MessageBoxButtons), CType(ResourceReader.ReadInt32(16340), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(16336), MessageBoxButtons), CType(ResourceReader.ReadInt32(16340), MessageBoxIcon))
             Exit Sub
         End If
-        Dim liste As Integer() = ProtectedSelfHolder115.Invoke(CashGridView)
+        Dim liste As Integer() = SelectedRowHandlesReader.Invoke(CashGridView)
         If CInt(Int32ArrayMeter.GetInt32Count(liste)) > ResourceReader.ReadInt32(16344) Then
-            Dim rep As Byte = CByte(SharedHolder117.Apply(StringTable2.GetString(34148), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(16348), MessageBoxButtons), CType(ResourceReader.ReadInt32(16352), MessageBoxIcon), CType(ResourceReader.ReadInt32(16356), MessageBoxDefaultButton)))
+            Dim rep As Byte = CByte(DefaultButtonMessageBoxShower.Invoke(StringTable2.GetString(34148), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(16348), MessageBoxButtons), CType(ResourceReader.ReadInt32(16352), MessageBoxIcon), CType(ResourceReader.ReadInt32(16356), MessageBoxDefaultButton)))
             If rep = ResourceReader.ReadInt32(16360) Then Exit Sub
         End If
         ' SM counts the sales whose pre-check at 47 fails; after the loop it decides whether a
         ' report is shown.
         SM = ResourceReader.ReadInt32(16364)
-        ProtectedSelfHolder020.Invoke(CashGridView)
+        GridViewBeginUpdater.Invoke(CashGridView)
 
         For idx As Integer = CInt(Int32ArrayMeter.GetInt32Count(liste)) - ResourceReader.ReadInt32(16368) To ResourceReader.ReadInt32(16428) Step ResourceReader.ReadInt32(16424)
             ' This per-row check can leave the whole method mid-loop. Remaining rows stay
             ' untouched, and neither the closing grid call nor the failure report runs.
-            If Holder23.Apply(SelfHolder134.Invoke(CriteriaBuilder.Invoke(CashGridView, ProtectedSelfHolder041.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
+            If ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(CashGridView, FocusedRowHandleReader.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
             rowHandle = liste(idx)
             If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) <> ResourceReader.ReadInt32(16380) Then Continue For
-            recordId = ExpiryMonitor.Apply(Holder067.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
+            recordId = ExpiryMonitor.Apply(GridViewCellValueReader.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
             sql = InstanceHolder095.Apply(StringTable2.GetString(34316), SlotHolder009.Apply(recordId), StringTable2.GetString(34710))
-            If ProtectedSelfHolder081.Invoke(_dataBase, sql) = ResourceReader.ReadInt32(16384) Then
+            If RecordCountReader.Invoke(_dataBase, sql) = ResourceReader.ReadInt32(16384) Then
                 DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(32243), SlotHolder009.Apply(recordId))
                 ' The shared connection is opened only conditionally; the command below depends on
                 ' it.
-                If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(16388) Then Holder081.Invoke(DatabaseModule.Connection)
+                If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(16388) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
                 cmd = PlanHolder.Apply()
-                Holder49.Invoke(cmd, DatabaseModule.Connection)
+                CommandConnectionSetter.Invoke(cmd, DatabaseModule.Connection)
                 StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
                 ' The reader lives in the shared DatabaseModule.Reader and is closed at 64, before
                 ' the next statements run.
-                DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+                DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmd)
                 Try
-                While InstanceHolder109.Invoke(DatabaseModule.Reader)
+                While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
                     parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(16392))
                     parts(ResourceReader.ReadInt32(16396)) = StringTable2.GetString(32342)
                     parts(ResourceReader.ReadInt32(16400)) = StaffRoster.Apply(DoubleConverter.Apply(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
                     parts(ResourceReader.ReadInt32(16404)) = StringTable2.GetString(32439)
-                    parts(ResourceReader.ReadInt32(16408)) = SlotHolder009.Apply(Holder23.Apply(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
+                    parts(ResourceReader.ReadInt32(16408)) = SlotHolder009.Apply(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                     parts(ResourceReader.ReadInt32(16412)) = ""
                     ' Each reader row yields one statement, executed while the reader is still
                     ' open.
@@ -85,14 +85,14 @@ Partial Public Class frmCashMain
                 BarcodeLabels.Invoke(CashGridView, rowHandle)
                 ModuleHolder.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(PanelRegistry.Invoke(CashGridView)), StringTable2.GetString(29550)))
                 ' This reads CountLabel's measures, so it must follow the text update above.
-                AddressHolder.Invoke(CountSuffixLabel, CompanyHolder.Invoke(CountLabel) + InstanceHolder021.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
+                AddressHolder.Invoke(CountSuffixLabel, CompanyHolder.Invoke(CountLabel) + ControlWidthReader.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
             Else
                 SM = SM + ResourceReader.ReadInt32(16420)
             End If
         Next
         SessionTimer.Invoke(CashGridView)
         If SM > ResourceReader.ReadInt32(16432) Then
-            SelfHolder112.Apply(StringTable2.GetString(34773), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(16436), MessageBoxButtons), CType(ResourceReader.ReadInt32(16440), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(StringTable2.GetString(34773), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(16436), MessageBoxButtons), CType(ResourceReader.ReadInt32(16440), MessageBoxIcon))
         End If
     End Sub
 

@@ -18,7 +18,7 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        SlotHolder062.Attach(Me)
+        ObjectDisposer.Invoke(Me)
         XericHolder.Apply(Me)
     End Sub
 
@@ -40,7 +40,7 @@ Partial Public Class frmCashMain
                 Else
                     matched = CInt(keyCode) = ResourceReader.ReadInt32(14544)
                     If matched Then
-                        StockTracker2.Attach(e, ResourceReader.ReadInt32(14548) <> 0)
+                        KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(14548) <> 0)
                     Else
                         ' This key returns without any action, so it never reaches the close check
                         ' below.
@@ -57,7 +57,7 @@ Partial Public Class frmCashMain
 
     Private Sub InitializeLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FuelHolder.Apply(LocaleHolder.Apply(StringTable2.GetString(538), ResourceReader.ReadSingle(14560), CType(ResourceReader.ReadInt32(14564), System.Drawing.FontStyle), CType(ResourceReader.ReadInt32(14568), System.Drawing.GraphicsUnit), CByte(ResourceReader.ReadInt32(14572))))
-        Holder049.Attach(Me, ResourceReader.ReadInt32(14576) <> 0)
+        ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(14576) <> 0)
         VesperHolder.Attach(Me, ResourceReader.ReadInt32(14580) <> 0)
         DrinkHolder.Attach(Me, ResourceReader.ReadInt32(14584) <> 0)
         DimensionHolder.Attach(Me, CType(ResourceReader.ReadInt32(14588), System.Windows.Forms.FormBorderStyle))
@@ -66,7 +66,7 @@ Partial Public Class frmCashMain
         ModuleHolder.Attach(TxtSearch, "")
         ' The value is the sum of two values taken from TxtSearch plus a fixed amount, so
         ' TxtSearch must be set up before this line.
-        AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(TxtSearch) + InstanceHolder021.Attach(TxtSearch) + ResourceReader.ReadInt32(14596))
+        AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(TxtSearch) + ControlWidthReader.Invoke(TxtSearch) + ResourceReader.ReadInt32(14596))
         Holder043.Attach(TxtProduct)
         ' FormLoad also calls this when IsLocked is set.
         ConfigureGridColumns()

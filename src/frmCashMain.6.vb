@@ -11,27 +11,27 @@ Partial Public Class frmCashMain
         GridRefresher.Invoke(grvGrupoProduct)
         CostCenters.Invoke(QuantityRounder.Invoke(grvGrupoProduct))
         YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15480) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15484))
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15484))
 
         Dim secondColumn As GridColumn
-        Dim firstColumn As GridColumn = SharedHolder129.InvokeStatic()
+        Dim firstColumn As GridColumn = GridColumnFactory.Invoke()
         ' Each column is looked up on the view by field name; the group summary item below must be
         ' given the same name, or it totals a different field.
         firstColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(18436))
-        SummaryTypeSetter.Invoke(Holder003.Invoke(firstColumn), ResourceReader.ReadInt32(15488))
-        ScheduleHolder.Invoke(Holder003.Invoke(firstColumn), StringTable2.GetString(31600))
+        SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), ResourceReader.ReadInt32(15488))
+        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), StringTable2.GetString(31600))
         Dim firstGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
 
-        secondColumn = SharedHolder129.InvokeStatic()
+        secondColumn = GridColumnFactory.Invoke()
         secondColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27700))
-        SummaryTypeSetter.Invoke(Holder003.Invoke(secondColumn), ResourceReader.ReadInt32(15496))
-        ScheduleHolder.Invoke(Holder003.Invoke(secondColumn), StringTable2.GetString(31518))
+        SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), ResourceReader.ReadInt32(15496))
+        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), StringTable2.GetString(31518))
         Dim secondGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
 
-        Dim thirdColumn As GridColumn = SharedHolder129.InvokeStatic()
+        Dim thirdColumn As GridColumn = GridColumnFactory.Invoke()
         thirdColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(17092))
-        SummaryTypeSetter.Invoke(Holder003.Invoke(thirdColumn), ResourceReader.ReadInt32(15504))
-        ScheduleHolder.Invoke(Holder003.Invoke(thirdColumn), StringTable2.GetString(31559))
+        SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), ResourceReader.ReadInt32(15504))
+        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), StringTable2.GetString(31559))
         Dim thirdGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
     End Sub
 
@@ -67,10 +67,10 @@ Partial Public Class frmCashMain
             ' The query text goes through the shared DatabaseModule.SqlText, which the next call
             ' reads, so it must be assigned first.
             DatabaseModule.SqlText = StringTable2.GetString(31633)
-            If ProtectedSelfHolder081.Invoke(_dataBase, DatabaseModule.SqlText) > ResourceReader.ReadInt32(15524) Then
+            If RecordCountReader.Invoke(_dataBase, DatabaseModule.SqlText) > ResourceReader.ReadInt32(15524) Then
                 ' Returning here leaves IsDataLoaded and IsLocked untouched and the detail form
                 ' unopened.
-                SelfHolder112.InvokeStatic(StringTable2.GetString(31684), StringTable2.GetString(9311), ResourceReader.ReadInt32(15528), ResourceReader.ReadInt32(15532))
+                MessageBoxPrompter.Invoke(StringTable2.GetString(31684), StringTable2.GetString(9311), ResourceReader.ReadInt32(15528), ResourceReader.ReadInt32(15532))
                 Return
             End If
         End If
@@ -103,9 +103,9 @@ Partial Public Class frmCashMain
         If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
         Else
             Try
-                _lastRecordCount = Holder23.InvokeStatic(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grvGrupoProduct, ProtectedSelfHolder041.Invoke(grvGrupoProduct), CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27322)))))
+                _lastRecordCount = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grvGrupoProduct, FocusedRowHandleReader.Invoke(grvGrupoProduct), CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27322)))))
                 ' Or, not OrElse, so both operands are always evaluated.
-                If Holder011.InvokeStatic(_lastRecordCount) Or If(_lastRecordCount > ResourceReader.ReadInt32(15576), 1, 0) = ResourceReader.ReadInt32(15580) Then
+                If NothingChecker.InvokeStatic(_lastRecordCount) Or If(_lastRecordCount > ResourceReader.ReadInt32(15576), 1, 0) = ResourceReader.ReadInt32(15580) Then
                     Return
                 End If
                 ' The view is checked again after IsExported is set, and this second check can
@@ -160,7 +160,7 @@ Partial Public Class frmCashMain
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(15668) Then
             HandleBlankEvent(sender, e)
-            StockTracker2.Invoke(e, ResourceReader.ReadInt32(15672) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(15672) <> 0)
         End If
     End Sub
 

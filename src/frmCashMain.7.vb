@@ -25,18 +25,18 @@ Partial Public Class frmCashMain
             GridRefresher.Invoke(grdViewLoadBook)
             CostCenters.Invoke(QuantityRounder.Invoke(grdViewLoadBook))
             ' Both calls act on the same column, which the first summary item names as well.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15700))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15700))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15704) <> 0)
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(grdViewLoadBook), CType(ResourceReader.ReadInt32(15708), GroupFooterShowMode))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(grdViewLoadBook), CType(ResourceReader.ReadInt32(15708), GroupFooterShowMode))
 
-            firstItem = Holder120.Run()
-            Holder084.Invoke(firstItem, StringTable2.GetString(17178))
+            firstItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(firstItem, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(firstItem, CType(ResourceReader.ReadInt32(15712), SummaryItemType))
             ScheduleHolder.Invoke(firstItem, StringTable2.GetString(31885))
             Dim firstIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), firstItem)
 
-            secondItem = Holder120.Run()
-            Holder084.Invoke(secondItem, StringTable2.GetString(27584))
+            secondItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(secondItem, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(secondItem, CType(ResourceReader.ReadInt32(15716), SummaryItemType))
             ScheduleHolder.Invoke(secondItem, StringTable2.GetString(31930))
             ' Only the second item is also tied to a column object; the first gets its column by
@@ -69,14 +69,14 @@ Partial Public Class frmCashMain
             bFlag = AppFlags.IsQuietMode
             ' In quiet mode only a message box is shown and the cash day is not closed.
             If bFlag Then
-                Dim rs As DialogResult = SelfHolder112.Run(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(15728), MessageBoxButtons), CType(ResourceReader.ReadInt32(15732), MessageBoxIcon))
+                Dim rs As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(15728), MessageBoxButtons), CType(ResourceReader.ReadInt32(15732), MessageBoxIcon))
             Else
                 Try
                     ' The id and the close date are read from the same grid row, so the date in
                     ' the prompt matches the records that get updated.
-                    nSqlId = Holder23.Run(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grdViewLoadBook, ProtectedSelfHolder041.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27322)))))
-                    sCloseDate = SelfHolder134.Invoke(CriteriaBuilder.Invoke(grdViewLoadBook, ProtectedSelfHolder041.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17092))))
-                    cd = CByte(SharedHolder117.Run(DayHolder.Run(StringTable2.GetString(32113), sCloseDate), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(15736), MessageBoxButtons), CType(ResourceReader.ReadInt32(15740), MessageBoxIcon), CType(ResourceReader.ReadInt32(15744), MessageBoxDefaultButton)))
+                    nSqlId = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27322)))))
+                    sCloseDate = SelfHolder134.Invoke(CriteriaBuilder.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17092))))
+                    cd = CByte(DefaultButtonMessageBoxShower.Invoke(DayHolder.Run(StringTable2.GetString(32113), sCloseDate), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(15736), MessageBoxButtons), CType(ResourceReader.ReadInt32(15740), MessageBoxIcon), CType(ResourceReader.ReadInt32(15744), MessageBoxDefaultButton)))
                     bFlag = (cd = ResourceReader.ReadInt32(15748))
                     ' Nothing is written unless the answer to the close prompt matches the
                     ' expected result.
@@ -84,23 +84,23 @@ Partial Public Class frmCashMain
                         DatabaseModule.SqlText = DayHolder.Run(StringTable2.GetString(32243), SlotHolder009.Run(nSqlId))
                         bFlag = (CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(15752))
                         ' The command built next uses this same connection.
-                        If bFlag Then Holder081.Invoke(DatabaseModule.Connection)
+                        If bFlag Then ConnectionOpener.Invoke(DatabaseModule.Connection)
                         Cmm = PlanHolder.Run()
-                        Holder49.Invoke(Cmm, DatabaseModule.Connection)
+                        CommandConnectionSetter.Invoke(Cmm, DatabaseModule.Connection)
                         StatusBarHolder.Invoke(Cmm, DatabaseModule.SqlText)
-                        DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(Cmm)
+                        DatabaseModule.Reader = CommandReaderExecutor.Invoke(Cmm)
 
                         ' Each row gives one update statement, run through _dataBase while the
                         ' reader is still open. An exception in any row skips the remaining rows
                         ' and the status refresh, closes the reader, and goes on to the
                         ' handler.
                         Try
-                        While InstanceHolder109.Invoke(DatabaseModule.Reader)
+                        While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
                             sNewCmm = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(15756))
                             sNewCmm(ResourceReader.ReadInt32(15760)) = StringTable2.GetString(32342)
                             sNewCmm(ResourceReader.ReadInt32(15764)) = StaffRoster.Run(DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
                             sNewCmm(ResourceReader.ReadInt32(15768)) = StringTable2.GetString(32439)
-                            sNewCmm(ResourceReader.ReadInt32(15772)) = SlotHolder009.Run(Holder23.Run(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
+                            sNewCmm(ResourceReader.ReadInt32(15772)) = SlotHolder009.Run(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                             ' The last slot is left empty before the parts are joined into one
                             ' statement.
                             sNewCmm(ResourceReader.ReadInt32(15776)) = ""
@@ -121,11 +121,11 @@ Partial Public Class frmCashMain
                             Dim bDone As Boolean = ZincHolder.Invoke(_dataBase, sQuery)
                             Dim rsDone As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
                         End If
-                        BarcodeLabels.Invoke(grdViewLoadBook, ProtectedSelfHolder041.Invoke(grdViewLoadBook))
+                        BarcodeLabels.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook))
                         ModuleHolder.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(PanelRegistry.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
                         ' picStatus is placed from two values read off lblStatus plus a fixed
                         ' offset, so this must run after the label text is set.
-                        AddressHolder.Invoke(picStatus, CompanyHolder.Invoke(lblStatus) + InstanceHolder021.Invoke(lblStatus) + ResourceReader.ReadInt32(15780))
+                        AddressHolder.Invoke(picStatus, CompanyHolder.Invoke(lblStatus) + ControlWidthReader.Invoke(lblStatus) + ResourceReader.ReadInt32(15780))
                     End If
                 Catch exc As Exception
                     NavigationBar.Run(exc)

@@ -16,17 +16,17 @@ Partial Public Class frmCashToInvoice
         Else
             ' Read from the row and column picked by index 18392 and converted to Long, so a
             ' fractional value is not kept as read.
-            _lastCashAmount = Support.ExpiryMonitor.Call(Support.Holder067.Invoke(SplitsView, Support.ProtectedSelfHolder115.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18392)), Support.StringTable2.GetString(27322)))
+            _lastCashAmount = Support.ExpiryMonitor.Call(Support.GridViewCellValueReader.Invoke(SplitsView, Support.SelectedRowHandlesReader.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18392)), Support.StringTable2.GetString(27322)))
             ' Stops before any prompt when the amount fails either test, so no bill number is read
             ' and no flags are touched.
-            condition = Support.Holder011.Call(CObj(_lastCashAmount)) Or (If(_lastCashAmount > Support.ConstantTable.ReadInt32(18396), 1, 0) = Support.ConstantTable.ReadInt32(18400))
+            condition = Support.NothingChecker.Call(CObj(_lastCashAmount)) Or (If(_lastCashAmount > Support.ConstantTable.ReadInt32(18396), 1, 0) = Support.ConstantTable.ReadInt32(18400))
             If condition Then
                 Exit Sub
             End If
-            billNumber = Support.SharedHolder062.Call(Support.Holder067.Invoke(SplitsView, Support.ProtectedSelfHolder115.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18404)), Support.StringTable2.GetString(17092)))
+            billNumber = Support.SharedHolder062.Call(Support.GridViewCellValueReader.Invoke(SplitsView, Support.SelectedRowHandlesReader.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18404)), Support.StringTable2.GetString(17092)))
             ' The bill number sits between two fixed strings in the prompt; the result is narrowed
             ' to Byte before comparing.
-            answer = CByte(Support.SharedHolder117.Call(Support.InstanceHolder095.Call(Support.StringTable2.GetString(38509), billNumber, Support.StringTable2.GetString(38592)), Support.StringTable2.GetString(38629), CType(Support.ConstantTable.ReadInt32(18408), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18412), MessageBoxIcon), CType(Support.ConstantTable.ReadInt32(18416), MessageBoxDefaultButton)))
+            answer = CByte(Support.DefaultButtonMessageBoxShower.Invoke(Support.InstanceHolder095.Call(Support.StringTable2.GetString(38509), billNumber, Support.StringTable2.GetString(38592)), Support.StringTable2.GetString(38629), CType(Support.ConstantTable.ReadInt32(18408), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18412), MessageBoxIcon), CType(Support.ConstantTable.ReadInt32(18416), MessageBoxDefaultButton)))
             condition = answer = Support.ConstantTable.ReadInt32(18420)
             If condition Then
                 ' Checked again after the prompt, so the module flags are left unchanged if the
@@ -49,14 +49,14 @@ Partial Public Class frmCashToInvoice
         ' form stays open.
         If CType(Support.ReminderQueue.Call(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
             Dim detailForm As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
-            Dim answer As DialogResult = Support.SelfHolder112.Call(Support.StringTable2.GetString(38666), "", CType(Support.ConstantTable.ReadInt32(18440), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18444), MessageBoxIcon))
+            Dim answer As DialogResult = Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(38666), "", CType(Support.ConstantTable.ReadInt32(18440), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18444), MessageBoxIcon))
             Support.ServiceChargeHolder.Invoke(detailForm, Support.ConstantTable.ReadInt32(18448) <> 0)
             detailForm = Support.InvoiceDetailFormHolder.EmptyInvoice
         Else
             Support.ReportContext.ActiveDocument.Instance = My.Forms.frmMessage
             Dim dialogAnswer As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.Instance)
             ' This form closes before the new detail screen is parented, docked and shown.
-            Support.SelfHolder089.Call()
+            Support.PendingEventsProcessor.Execute()
             Support.FormCloser.Invoke(Me)
             Dim newForm As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
             Support.AboutBox.Invoke(newForm, Support.ReportContext.ActiveDocument.MainForm)
@@ -108,7 +108,7 @@ Partial Public Class frmCashToInvoice
         If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(18536) Then
             ConvertCashToInvoice(Support.ReportSourceResolver.Call(sender), e)
             ' The key event is marked only after the conversion call returns.
-            Support.StockTracker2.Invoke(e, Support.ConstantTable.ReadInt32(18540) <> 0)
+            Support.KeyHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(18540) <> 0)
         End If
     End Sub
 
@@ -133,17 +133,17 @@ Partial Public Class frmCashToInvoice
             Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(SplitsView))
             Support.ExtraCharges.Invoke(chkGroupFooter, Support.ConstantTable.ReadInt32(18564) <> 0)
             Support.ExtraCharges.Invoke(chkDetailFooter, Support.ConstantTable.ReadInt32(18568) <> 0)
-            Support.SlotHolder144.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18572))
+            Support.GroupIndexSetter.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18572))
             Support.ReceiptPrinter2.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18576) <> 0)
             ' The footer mode is set before the items are added.
-            Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(SplitsView), CType(Support.ConstantTable.ReadInt32(18580), GroupFooterShowMode))
+            Support.GroupFooterModeSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(SplitsView), CType(Support.ConstantTable.ReadInt32(18580), GroupFooterShowMode))
             ' The first item uses the same column key as the footer change above.
-            Dim firstItem As GridGroupSummaryItem = Support.Holder120.Call()
-            Support.Holder084.Invoke(firstItem, Support.StringTable2.GetString(17178))
+            Dim firstItem As GridGroupSummaryItem = Support.GroupSummaryItemFactory.Invoke()
+            Support.SummaryFieldNameSetter.Invoke(firstItem, Support.StringTable2.GetString(17178))
             Support.SummaryTypeSetter.Invoke(firstItem, CType(Support.ConstantTable.ReadInt32(18584), SummaryItemType))
             Dim firstIndex As Integer = Support.ItemHolder.Invoke(Support.QuantityRounder.Invoke(SplitsView), firstItem)
-            Dim secondItem As GridGroupSummaryItem = Support.Holder120.Call()
-            Support.Holder084.Invoke(secondItem, Support.StringTable2.GetString(27584))
+            Dim secondItem As GridGroupSummaryItem = Support.GroupSummaryItemFactory.Invoke()
+            Support.SummaryFieldNameSetter.Invoke(secondItem, Support.StringTable2.GetString(27584))
             Support.SummaryTypeSetter.Invoke(secondItem, CType(Support.ConstantTable.ReadInt32(18588), SummaryItemType))
             ' Only the second item gets a display format and is tied to its own column.
             Support.ScheduleHolder.Invoke(secondItem, Support.StringTable2.GetString(31930))

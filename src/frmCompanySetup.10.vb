@@ -21,7 +21,7 @@ Partial Public Class frmCompanySetup
                 Support.ComboBoxLoader.Invoke(_comboBoxData, Me.newComboBox, Support.StringTable2.GetString(53489),
                                               Support.StringTable2.GetString(53512), Support.StringTable2.GetString(53537))
                 displayName = Support.DayHolder.Run(Support.StringTable2.GetString(62560), Support.SelfHolder007.Run(_companyId))
-                Support.Holder14.Invoke(_comboBoxData, Me.newComboBox, displayName, Support.StringTable2.GetString(53512))
+                Support.ComboBoxQueryTextSetter.Invoke(_comboBoxData, Me.newComboBox, displayName, Support.StringTable2.GetString(53512))
             Else
                 Support.ComboBoxLoader.Invoke(_comboBoxData, Me.newComboBox, Support.StringTable2.GetString(53489),
                                               Support.StringTable2.GetString(53512), Support.StringTable2.GetString(53537))
@@ -45,75 +45,75 @@ Partial Public Class frmCompanySetup
     ''' SlotHolder130 call, and every other character is judged by a StringDateHelpers check.
     ''' </summary>
     Private Sub OnFirstFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31760) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31760) Then
             Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31764) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnSecondFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31768) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31768) Then
             Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31772) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnThirdFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31776) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31776) Then
             Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31780) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnFourthFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31784) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31784) Then
             Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31788) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             ' This field and the eighth use IsSignedDigitCode; the other six use IsWeekendDay.
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnFifthFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31792) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31792) Then
             Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31796) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnSixthFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31800) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31800) Then
             Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31804) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnSeventhFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31808) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31808) Then
             Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31812) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnEighthFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31816) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31816) Then
             Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31820) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 #End Region ' Key Part
@@ -123,8 +123,8 @@ Partial Public Class frmCompanySetup
         Dim dialog As OpenFileDialog = Support.CodeGenerator.Run()
         Dim logoImage As System.Drawing.Image
         Dim fileInfo As FileInfo
-        Support.SlotHolder094.Invoke(dialog, Support.DatabaseModule.MessageText)
-        Support.ProtectedSelfHolder053.Invoke(dialog, Support.StringTable2.GetString(62890))
+        Support.DialogFileNameSetter.Invoke(dialog, Support.DatabaseModule.MessageText)
+        Support.FileDialogTitleSetter.Invoke(dialog, Support.StringTable2.GetString(62890))
         Support.ReorderRules.Invoke(dialog, Support.StringTable2.GetString(62917))
         Support.HeaderHolder.Invoke(dialog, Support.ResourceReader.ReadInt32(31824))
         Support.ReportFilter.Invoke(dialog, Support.ResourceReader.ReadInt32(31828) <> 0)
@@ -138,7 +138,7 @@ Partial Public Class frmCompanySetup
             ' The type check reads the dialog path again; here it holds the same value as
             ' _imagePath.
             If If(Support.StringDateHelpers.IsValidImageFile(Support.AuditHolder.Invoke(dialog)), 1, 0) = Support.ResourceReader.ReadInt32(31836) Then
-                Dim invalidResult As DialogResult = Support.SelfHolder112.Run(Support.StringTable2.GetString(63042), Support.StringTable2.GetString(3688),
+                Dim invalidResult As DialogResult = Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(63042), Support.StringTable2.GetString(3688),
                                                                               CType(Support.ResourceReader.ReadInt32(31840), MessageBoxButtons),
                                                                               CType(Support.ResourceReader.ReadInt32(31844), MessageBoxIcon))
                 _imagePath = _previousImagePath
@@ -146,11 +146,11 @@ Partial Public Class frmCompanySetup
             End If
             ' Checks run in order: type, file size, pixel size. Each later check is reached only
             ' when the earlier ones pass, and the image is opened only after the file size check.
-            fileInfo = Support.SelfHolder088.Run(_imagePath)
+            fileInfo = Support.FileInfoFactory.Run(_imagePath)
             ' The limit test and the figure shown in the message divide the file size by
             ' separately stored constants. Changing one does not change the other.
             If Support.CostCenterHolder.Invoke(fileInfo) / Support.ResourceReader.ReadDouble(31848) > Support.ResourceReader.ReadDouble(31856) Then
-                Dim sizeResult As DialogResult = Support.SelfHolder112.Run(Support.InstanceHolder095.Run(Support.StringTable2.GetString(63159),
+                Dim sizeResult As DialogResult = Support.MessageBoxPrompter.Invoke(Support.InstanceHolder095.Run(Support.StringTable2.GetString(63159),
                                                                            Support.SlotHolder026.Run(Support.CostCenterHolder.Invoke(fileInfo) / Support.ResourceReader.ReadDouble(31864), Support.StringTable2.GetString(63210)),
                                                                            Support.StringTable2.GetString(63221)),
                                                                            Support.StringTable2.GetString(3923),
@@ -162,16 +162,16 @@ Partial Public Class frmCompanySetup
             logoImage = Support.SelfHolder013.Run(_imagePath)
             ' And, not AndAlso, evaluates both measures. The image is rejected only when both
             ' exceed their limits, so one oversized measure on its own passes.
-            If Support.Holder55.Invoke(logoImage) > Support.ResourceReader.ReadInt32(31880) And Support.FjordHolder.Invoke(logoImage) > Support.ResourceReader.ReadInt32(31884) Then
+            If Support.ImageWidthReader.Invoke(logoImage) > Support.ResourceReader.ReadInt32(31880) And Support.FjordHolder.Invoke(logoImage) > Support.ResourceReader.ReadInt32(31884) Then
                 ' Each part is placed by a stored index, so the message order follows those
                 ' constants, not the order of these lines.
                 messageParts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(31888))
                 messageParts(Support.ResourceReader.ReadInt32(31892)) = Support.StringTable2.GetString(63292)
-                messageParts(Support.ResourceReader.ReadInt32(31896)) = Support.SlotHolder026.Run(Support.Holder55.Invoke(logoImage), Support.StringTable2.GetString(63210))
+                messageParts(Support.ResourceReader.ReadInt32(31896)) = Support.SlotHolder026.Run(Support.ImageWidthReader.Invoke(logoImage), Support.StringTable2.GetString(63210))
                 messageParts(Support.ResourceReader.ReadInt32(31900)) = Support.StringTable2.GetString(63353)
                 messageParts(Support.ResourceReader.ReadInt32(31904)) = Support.SlotHolder026.Run(Support.FjordHolder.Invoke(logoImage), Support.StringTable2.GetString(63210))
                 messageParts(Support.ResourceReader.ReadInt32(31908)) = Support.StringTable2.GetString(63392)
-                Dim dimensionResult As DialogResult = Support.SelfHolder112.Run(Support.SharedHolder031.Run(messageParts), Support.StringTable2.GetString(3923),
+                Dim dimensionResult As DialogResult = Support.MessageBoxPrompter.Invoke(Support.SharedHolder031.Run(messageParts), Support.StringTable2.GetString(3923),
                                                                                 CType(Support.ResourceReader.ReadInt32(31912), MessageBoxButtons),
                                                                                 CType(Support.ResourceReader.ReadInt32(31916), MessageBoxIcon))
                 logoImage.Dispose()

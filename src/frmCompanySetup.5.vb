@@ -6,7 +6,7 @@ Partial Public Class frmCompanySetup
     ''' Takes FormClosed arguments, so both helpers receive this form after it closes.
     ''' </summary>
     Private Sub HandleCompanySetupClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Support.SlotHolder062.Release(Me)
+        Support.ObjectDisposer.Invoke(Me)
         Support.XericHolder.Refresh(Me)
     End Sub
 

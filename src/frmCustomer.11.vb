@@ -24,18 +24,18 @@ Partial Public Class frmCustomer
             SlotHolder075.Invoke(ctlCO_ADDRESS, "")
             SlotHolder075.Invoke(ctlCO_PHONE, "")
             SlotHolder075.Invoke(ctlCO_FAX, "")
-            ' Email, website, registration number and mobile are reset through Holder114 with no
+            ' Email, website, registration number and mobile are reset through TextResetter with no
             ' value, not set to an empty string like the other fields.
-            Holder114.Invoke(ctlCO_EMAIL)
-            Holder114.Invoke(ctlCO_WEBSITE)
-            Holder114.Invoke(ctlCO_REG_NO)
+            TextResetter.Invoke(ctlCO_EMAIL)
+            TextResetter.Invoke(ctlCO_WEBSITE)
+            TextResetter.Invoke(ctlCO_REG_NO)
             SlotHolder075.Invoke(ctlCO_DESIGNATION, "")
             SlotHolder075.Invoke(ctlCO_CONTACT_PERSON, "")
-            Holder114.Invoke(ctlCO_CONTACT_MOBILE)
+            TextResetter.Invoke(ctlCO_CONTACT_MOBILE)
             SlotHolder075.Invoke(ctlCO_REMARKS, "")
             SlotHolder075.Invoke(ctlCO_LOGO, "")
             SlotHolder075.Invoke(ctlCO_ICON, "")
-            SlotHolder052.Invoke(FINavigator, ConstantTable.GetValue(38840) <> 0)
+            ControlVisibilitySetter.Invoke(FINavigator, ConstantTable.GetValue(38840) <> 0)
             Holder029.Invoke(FINavigator, ConstantTable.GetValue(38844) <> 0)
             Holder029.Invoke(ctlCO_NAME, ConstantTable.GetValue(38848) <> 0)
             Holder029.Invoke(ctlCO_ADDRESS, ConstantTable.GetValue(38852) <> 0)
@@ -71,7 +71,7 @@ Partial Public Class frmCustomer
             Holder029.Invoke(ctlCO_REMARKS, ConstantTable.GetValue(38960) <> 0)
             Holder029.Invoke(ctlCO_LOGO, ConstantTable.GetValue(38964) <> 0)
             Holder029.Invoke(ctlCO_ICON, ConstantTable.GetValue(38968) <> 0)
-            SlotHolder052.Invoke(FINavigator, ConstantTable.GetValue(38972) <> 0)
+            ControlVisibilitySetter.Invoke(FINavigator, ConstantTable.GetValue(38972) <> 0)
             Holder029.Invoke(FINavigator, ConstantTable.GetValue(38976) <> 0)
         End If
     End Sub
@@ -81,7 +81,7 @@ Partial Public Class frmCustomer
         ' delete.
         SetControlsEnabled(ConstantTable.GetValue(38980) <> 0)
         Holder029.Invoke(btnDELETE, ConstantTable.GetValue(38984) <> 0)
-        SlotHolder052.Invoke(btnDELETE, ConstantTable.GetValue(38988) <> 0)
+        ControlVisibilitySetter.Invoke(btnDELETE, ConstantTable.GetValue(38988) <> 0)
     End Sub
 
     ''' <summary>
@@ -99,37 +99,37 @@ Partial Public Class frmCustomer
         If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomer))) = ConstantTable.GetValue(38992) Then
         Else
             ' Rows whose value in this column equals the configured value are never deleted.
-            If ExpiryMonitor.Execute(Holder067.Invoke(gvCustomer, ProtectedSelfHolder115.Invoke(gvCustomer)(ConstantTable.GetValue(38996)), StringTable2.GetString(14184))) = ConstantTable.GetValue(39000) Then
+            If ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(38996)), StringTable2.GetString(14184))) = ConstantTable.GetValue(39000) Then
                 Exit Sub
             End If
             Holder043.Invoke(grdCustomer)
-            lngCoId = ExpiryMonitor.Execute(Holder067.Invoke(gvCustomer, ProtectedSelfHolder115.Invoke(gvCustomer)(ConstantTable.GetValue(39004)), StringTable2.GetString(14184)))
-            sCoName = SharedHolder062.Execute(Holder067.Invoke(gvCustomer, ProtectedSelfHolder115.Invoke(gvCustomer)(ConstantTable.GetValue(39008)), StringTable2.GetString(27406)))
+            lngCoId = ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(39004)), StringTable2.GetString(14184)))
+            sCoName = SharedHolder062.Execute(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(39008)), StringTable2.GetString(27406)))
             cmd = InstanceHolder095.Execute(StringTable2.GetString(73415), SlotHolder009.Execute(lngCoId), StringTable2.GetString(73809))
             ' Only the two usage checks are inside Try. A failure there reports the error and
             ' stops before the user is prompted.
             Try
                 ' A count above the threshold means other records still refer to this customer.
                 ' The message names it and nothing is deleted.
-                If ProtectedSelfHolder081.Invoke(_dataBase, cmd) > ConstantTable.GetValue(39012) Then
-                    SelfHolder112.Execute(InstanceHolder095.Execute(StringTable2.GetString(73852), sCoName, StringTable2.GetString(73889)), StringTable2.GetString(3923), CType(ConstantTable.GetValue(39016), MessageBoxButtons), CType(ConstantTable.GetValue(39020), MessageBoxIcon))
+                If RecordCountReader.Invoke(_dataBase, cmd) > ConstantTable.GetValue(39012) Then
+                    MessageBoxPrompter.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), sCoName, StringTable2.GetString(73889)), StringTable2.GetString(3923), CType(ConstantTable.GetValue(39016), MessageBoxButtons), CType(ConstantTable.GetValue(39020), MessageBoxIcon))
                     Exit Sub
                 End If
                 ' The second usage check runs only if the first one found nothing. Each check has
                 ' its own message.
                 cmd = InstanceHolder095.Execute(StringTable2.GetString(73988), SlotHolder009.Execute(lngCoId), StringTable2.GetString(73809))
-                If ProtectedSelfHolder081.Invoke(_dataBase, cmd) > ConstantTable.GetValue(39024) Then
-                    SelfHolder112.Execute(InstanceHolder095.Execute(StringTable2.GetString(73852), sCoName, StringTable2.GetString(74404)), StringTable2.GetString(3923), CType(ConstantTable.GetValue(39028), MessageBoxButtons), CType(ConstantTable.GetValue(39032), MessageBoxIcon))
+                If RecordCountReader.Invoke(_dataBase, cmd) > ConstantTable.GetValue(39024) Then
+                    MessageBoxPrompter.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), sCoName, StringTable2.GetString(74404)), StringTable2.GetString(3923), CType(ConstantTable.GetValue(39028), MessageBoxButtons), CType(ConstantTable.GetValue(39032), MessageBoxIcon))
                     Exit Sub
                 End If
             Catch ex
-                SelfHolder112.Execute(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ConstantTable.GetValue(39036), MessageBoxButtons), CType(ConstantTable.GetValue(39040), MessageBoxIcon))
+                MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ConstantTable.GetValue(39036), MessageBoxButtons), CType(ConstantTable.GetValue(39040), MessageBoxIcon))
                 Exit Sub
             End Try
 
             ' The prompt comes after both checks, so the user is asked only about a customer that
             ' the checks allow to be removed.
-            ans = CByte(SharedHolder117.Execute(DayHolder.Execute(StringTable2.GetString(74505), sCoName), StringTable2.GetString(32208), CType(ConstantTable.GetValue(39044), MessageBoxButtons), CType(ConstantTable.GetValue(39048), MessageBoxIcon), CType(ConstantTable.GetValue(39052), MessageBoxDefaultButton)))
+            ans = CByte(DefaultButtonMessageBoxShower.Invoke(DayHolder.Execute(StringTable2.GetString(74505), sCoName), StringTable2.GetString(32208), CType(ConstantTable.GetValue(39044), MessageBoxButtons), CType(ConstantTable.GetValue(39048), MessageBoxIcon), CType(ConstantTable.GetValue(39052), MessageBoxDefaultButton)))
             If ans = ConstantTable.GetValue(39056) Then
                 cmd = DayHolder.Execute(StringTable2.GetString(74594), SlotHolder009.Execute(lngCoId))
                 If ZincHolder.Invoke(_dataBase, cmd) Then
@@ -140,8 +140,8 @@ Partial Public Class frmCustomer
                 ' reported success. If the user declines, the form is left unchanged.
                 SetControlsEnabled(ConstantTable.GetValue(39060) <> 0)
                 Holder029.Invoke(btnDELETE, ConstantTable.GetValue(39064) <> 0)
-                SlotHolder052.Invoke(btnDELETE, ConstantTable.GetValue(39068) <> 0)
-                BarcodeLabels.Invoke(gvCustomer, ProtectedSelfHolder041.Invoke(gvCustomer))
+                ControlVisibilitySetter.Invoke(btnDELETE, ConstantTable.GetValue(39068) <> 0)
+                BarcodeLabels.Invoke(gvCustomer, FocusedRowHandleReader.Invoke(gvCustomer))
             End If
         End If
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class frmCustomer
             HandleCustomerSave(ReportSourceResolver.Execute(sender), e)
             SetControlsEnabled(ConstantTable.GetValue(39076) <> 0)
             Holder029.Invoke(btnDELETE, ConstantTable.GetValue(39080) <> 0)
-            SlotHolder052.Invoke(btnDELETE, ConstantTable.GetValue(39084) <> 0)
+            ControlVisibilitySetter.Invoke(btnDELETE, ConstantTable.GetValue(39084) <> 0)
         End If
     End Sub
 

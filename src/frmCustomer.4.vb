@@ -14,10 +14,10 @@ Partial Public Class frmCustomer
 
         Dim bCheck As Boolean = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomers))) = ResourceReader.ReadInt32(37020)
         If Not bCheck Then
-            lSelectedId = ExpiryMonitor.Execute(Holder067.Invoke(gvCustomers, ProtectedSelfHolder115.Invoke(gvCustomers)(ResourceReader.ReadInt32(37024)), StringTable2.GetString(14184)))
+            lSelectedId = ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomers, SelectedRowHandlesReader.Invoke(gvCustomers)(ResourceReader.ReadInt32(37024)), StringTable2.GetString(14184)))
             ' Stops with no message when either test holds, so the notice and the loading
             ' below are reached only for a selected id that passes both.
-            bCheck = Holder011.Execute(lSelectedId) Or (If(lSelectedId > ResourceReader.ReadInt32(37028), 1, 0) = ResourceReader.ReadInt32(37032))
+            bCheck = NothingChecker.Execute(lSelectedId) Or (If(lSelectedId > ResourceReader.ReadInt32(37028), 1, 0) = ResourceReader.ReadInt32(37032))
             If bCheck Then
                 Exit Sub
             End If
@@ -25,7 +25,7 @@ Partial Public Class frmCustomer
             ' One stored id shows a notice in place of loading a record.
             bCheck = (lSelectedId = ResourceReader.ReadInt32(37036))
             If bCheck Then
-                SelfHolder112.Execute(StringTable2.GetString(67212), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(37040), MessageBoxButtons), CType(ResourceReader.ReadInt32(37044), MessageBoxIcon))
+                MessageBoxPrompter.Invoke(StringTable2.GetString(67212), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(37040), MessageBoxButtons), CType(ResourceReader.ReadInt32(37044), MessageBoxIcon))
             Else
                 ' When chkNewEntry is checked, only txtId is touched and no record is read.
                 bCheck = TariffHolder.Invoke(chkNewEntry)
@@ -42,18 +42,18 @@ Partial Public Class frmCustomer
 
                     ' The record id is kept in _customerId so it outlives this handler; the
                     ' query below is built from this field, not from the local lSelectedId.
-                    _customerId = ExpiryMonitor.Execute(Holder067.Invoke(gvCustomers, ProtectedSelfHolder115.Invoke(gvCustomers)(ResourceReader.ReadInt32(37056)), StringTable2.GetString(14184)))
+                    _customerId = ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomers, SelectedRowHandlesReader.Invoke(gvCustomers)(ResourceReader.ReadInt32(37056)), StringTable2.GetString(14184)))
                     SetControlsEnabled(ResourceReader.ReadInt32(37060) <> 0)
 
                     DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(67317), SlotHolder009.Execute(_customerId), StringTable2.GetString(68303))
                     ' DatabaseModule holds one shared connection, so its state is tested
-                    ' before Holder081 acts on it.
+                    ' before ConnectionOpener acts on it.
                     bCheck = (CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(37064))
-                    If bCheck Then Holder081.Invoke(DatabaseModule.Connection)
-                    DatabaseModule.Adapter = SharedHolder082.Execute(DatabaseModule.SqlText, DatabaseModule.Connection)
-                    DatabaseModule.DataSet = SelfHolder017.Execute()
-                    InstanceHolder002.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
-                    dtCustomer = WarehouseHolder.Invoke(ProtectedSelfHolder073.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(37068))
+                    If bCheck Then ConnectionOpener.Invoke(DatabaseModule.Connection)
+                    DatabaseModule.Adapter = DataAdapterFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
+                    DatabaseModule.DataSet = DataSetFactory.Invoke()
+                    DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
+                    dtCustomer = WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(37068))
 
                     ' Every field reads from the same row of dtCustomer, each by its own
                     ' column name.
@@ -71,8 +71,8 @@ Partial Public Class frmCustomer
                     ' is matched against the current list; the column read at the next line is
                     ' the same one passed here as the loader's second name.
                     ComboBoxLoader.Invoke(_comboBoxData, cboGroup, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
-                    InstanceHolder096.Invoke(cboGroup, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37096)), StringTable2.GetString(53512)))))
-                    ValueAssigner.Invoke(cboGroup, Holder116.Invoke(cboGroup))
+                    ComboBoxTextSetter.Invoke(cboGroup, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37096)), StringTable2.GetString(53512)))))
+                    ValueAssigner.Invoke(cboGroup, LateBoundTextReader.Invoke(cboGroup))
 
                     SlotHolder075.Invoke(txtDetail4, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37100)), StringTable2.GetString(53573)))))
                     SlotHolder075.Invoke(txtDetail5, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37104)), StringTable2.GetString(53590)))))
@@ -84,18 +84,18 @@ Partial Public Class frmCustomer
 
                     ' chkStatus gets one of two stored flags depending on the result for this
                     ' column.
-                    bCheck = Holder0802.Execute(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37128)), StringTable2.GetString(53558))))
+                    bCheck = TextToBooleanConverter.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37128)), StringTable2.GetString(53558))))
                     If bCheck Then
-                        SlotHolder052.Invoke(chkStatus, ResourceReader.ReadInt32(37132) <> 0)
+                        ControlVisibilitySetter.Invoke(chkStatus, ResourceReader.ReadInt32(37132) <> 0)
                     Else
-                        SlotHolder052.Invoke(chkStatus, ResourceReader.ReadInt32(37136) <> 0)
+                        ControlVisibilitySetter.Invoke(chkStatus, ResourceReader.ReadInt32(37136) <> 0)
                     End If
 
                     ' The cleanup calls come after every field has been read from dtCustomer;
                     ' moving them earlier would leave the reads below without their data.
                     dtCustomer = DataTableHolder.Value
-                    InstanceHolder062.Invoke(DatabaseModule.DataSet)
-                    SlotHolder062.Invoke(DatabaseModule.Adapter)
+                    ResourceDisposer.Invoke(DatabaseModule.DataSet)
+                    ObjectDisposer.Invoke(DatabaseModule.Adapter)
                     ' _autoIdEnabled is reset only after a record has loaded in full.
                     _autoIdEnabled = ResourceReader.ReadInt32(37140) <> 0
                     Holder043.Invoke(txtId)

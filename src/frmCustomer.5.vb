@@ -6,7 +6,7 @@ Partial Public Class frmCustomer
 
 #Region "GridManipulation"
     Private Sub InitializeGridView()
-        Dim cut_objCol As GridColumn = Support.SharedHolder129.Create()
+        Dim cut_objCol As GridColumn = Support.GridColumnFactory.Invoke()
         Support.CostCenters.Invoke(Support.UnitHolder.Invoke(grdCustDetQuotationView))
 
         '1
@@ -16,7 +16,7 @@ Partial Public Class frmCustomer
         ' member of UnboundColumnType. Table offsets rise by 4 from 37144 to 37296, one 4-byte
         ' Int32 or Single per setting, so each new setting needs its own unused offset.
         Support.ScaleReader.Invoke(cut_objCol, CType(Support.ResourceReader.ReadInt32(37144), DevExpress.Data.UnboundColumnType))
-        Dim colIndex As Integer = Support.Holder036.Invoke(Support.UnitHolder.Invoke(grdCustDetQuotationView), cut_objCol)
+        Dim colIndex As Integer = Support.ColumnIndexFinder.Invoke(Support.UnitHolder.Invoke(grdCustDetQuotationView), cut_objCol)
         ' Any nonzero table value makes this True. Only zero gives False.
         Support.ReceiptPrinter2.Invoke(cut_objCol, Support.ResourceReader.ReadInt32(37148) <> 0)
 
@@ -30,23 +30,23 @@ Partial Public Class frmCustomer
 
         '3
         cut_objCol = Support.PaymentTerminal.Invoke(Support.UnitHolder.Invoke(grdCustDetQuotationView), Support.StringTable2.GetString(14163))
-        ' Blocks 3 to 5 pass SlotHolder145 the same string that created the column. Blocks 1, 2
+        ' Blocks 3 to 5 pass ColumnFieldNameSetter the same string that created the column. Blocks 1, 2
         ' and 6 make no such call.
-        Support.SlotHolder145.Invoke(cut_objCol, Support.StringTable2.GetString(14163))
+        Support.ColumnFieldNameSetter.Invoke(cut_objCol, Support.StringTable2.GetString(14163))
         Support.ProtectedSelfHolder090.Invoke(cut_objCol, Support.StringTable2.GetString(43786))
         Support.ScaleReader.Invoke(cut_objCol, CType(Support.ResourceReader.ReadInt32(37160), DevExpress.Data.UnboundColumnType))
         Support.ReceiptPrinter2.Invoke(cut_objCol, Support.ResourceReader.ReadInt32(37164) <> 0)
 
         '4
         cut_objCol = Support.PaymentTerminal.Invoke(Support.UnitHolder.Invoke(grdCustDetQuotationView), Support.StringTable2.GetString(32563))
-        Support.SlotHolder145.Invoke(cut_objCol, Support.StringTable2.GetString(32563))
+        Support.ColumnFieldNameSetter.Invoke(cut_objCol, Support.StringTable2.GetString(32563))
         Support.ProtectedSelfHolder090.Invoke(cut_objCol, Support.StringTable2.GetString(32590))
         Support.ScaleReader.Invoke(cut_objCol, CType(Support.ResourceReader.ReadInt32(37168), DevExpress.Data.UnboundColumnType))
         Support.ReceiptPrinter2.Invoke(cut_objCol, Support.ResourceReader.ReadInt32(37172) <> 0)
 
         '5
         cut_objCol = Support.PaymentTerminal.Invoke(Support.UnitHolder.Invoke(grdCustDetQuotationView), Support.StringTable2.GetString(27406))
-        Support.SlotHolder145.Invoke(cut_objCol, Support.StringTable2.GetString(27406))
+        Support.ColumnFieldNameSetter.Invoke(cut_objCol, Support.StringTable2.GetString(27406))
         Support.ProtectedSelfHolder090.Invoke(cut_objCol, Support.StringTable2.GetString(27431))
         Support.ScaleReader.Invoke(cut_objCol, CType(Support.ResourceReader.ReadInt32(37176), DevExpress.Data.UnboundColumnType))
         Support.ReceiptPrinter2.Invoke(cut_objCol, Support.ResourceReader.ReadInt32(37180) <> 0)
@@ -56,17 +56,17 @@ Partial Public Class frmCustomer
         Dim ctrlgrouppanel As GridView
         Support.ProtectedSelfHolder090.Invoke(cut_objCol, Support.StringTable2.GetString(13209))
         Support.ScaleReader.Invoke(cut_objCol, CType(Support.ResourceReader.ReadInt32(37184), DevExpress.Data.UnboundColumnType))
-        Support.ClaimHolder2.Invoke(Support.ProtectedSelfHolder100.Invoke(cut_objCol), CType(Support.ResourceReader.ReadInt32(37188), FormatType))
-        Support.ValueConverter.Invoke(Support.ProtectedSelfHolder100.Invoke(cut_objCol), Support.StringTable2.GetString(27601))
-        Support.ProtectedSelfHolder104.Invoke(Support.ProtectedSelfHolder125.Invoke(Support.Holder57.Invoke(cut_objCol)), CType(Support.ResourceReader.ReadInt32(37192), HorzAlignment))
-        Support.ProtectedSelfHolder104.Invoke(Support.ProtectedSelfHolder125.Invoke(Support.Holder095.Invoke(cut_objCol)), CType(Support.ResourceReader.ReadInt32(37196), HorzAlignment))
+        Support.FormatTypeSetter.Invoke(Support.DisplayFormatGetter.Invoke(cut_objCol), CType(Support.ResourceReader.ReadInt32(37188), FormatType))
+        Support.ValueConverter.Invoke(Support.DisplayFormatGetter.Invoke(cut_objCol), Support.StringTable2.GetString(27601))
+        Support.HorizontalAlignmentSetter.Invoke(Support.TextOptionsReader.Invoke(Support.CellAppearanceGetter.Invoke(cut_objCol)), CType(Support.ResourceReader.ReadInt32(37192), HorzAlignment))
+        Support.HorizontalAlignmentSetter.Invoke(Support.TextOptionsReader.Invoke(Support.HeaderAppearanceGetter.Invoke(cut_objCol)), CType(Support.ResourceReader.ReadInt32(37196), HorzAlignment))
         Support.ReceiptPrinter2.Invoke(cut_objCol, Support.ResourceReader.ReadInt32(37200) <> 0)
 
         ' ctrlgrouppanel
-        ctrlgrouppanel = Support.GridViewDirectCaster.CastToGridView(Support.Holder32.Invoke(grdCustomerList))
-        Support.SlotHolder068.Create(Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37204)))
+        ctrlgrouppanel = Support.GridViewDirectCaster.CastToGridView(Support.MainViewGetter.Invoke(grdCustomerList))
+        Support.DefaultAppearanceFontSetter.Create(Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37204)))
         Support.DeliveryRoutes.Invoke(Support.DepartmentHolder.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37208) <> 0)
-        Support.Holder006.Invoke(Support.ProtectedSelfHolder123.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37212) <> 0)
+        Support.GroupPanelShowSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37212) <> 0)
         Support.SupplierHolder.Invoke(Support.AppointmentHolder.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37216) <> 0)
         Support.TableOrders.Invoke(Support.AppointmentHolder.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37220) <> 0)
 
@@ -75,23 +75,23 @@ Partial Public Class frmCustomer
         Support.ImportReader.Invoke(grdCustDetQuotationView, Support.ResourceReader.ReadInt32(37228))
         ' FontStyle is a flags enum, so the stored integer can combine styles. For example, 3
         ' gives Bold plus Italic (1 + 2).
-        Support.Holder032.Invoke(Support.Holder079.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.FontFactory.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37232), CType(Support.ResourceReader.ReadInt32(37236), FontStyle)))
-        Support.Holder032.Invoke(Support.Holder121.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.FontFactory.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37240), CType(Support.ResourceReader.ReadInt32(37244), FontStyle)))
-        Support.Holder032.Invoke(Support.ChequeHolder2.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37248)))
-        Support.Holder032.Invoke(Support.Holder1002.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37252)))
+        Support.Holder032.Invoke(Support.HeaderPanelAppearanceReader.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.FontFactory.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37232), CType(Support.ResourceReader.ReadInt32(37236), FontStyle)))
+        Support.Holder032.Invoke(Support.FooterAppearanceGetter.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.FontFactory.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37240), CType(Support.ResourceReader.ReadInt32(37244), FontStyle)))
+        Support.Holder032.Invoke(Support.FocusedRowAppearanceGetter.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37248)))
+        Support.Holder032.Invoke(Support.SelectedRowAppearanceReader.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37252)))
         Support.Holder032.Invoke(Support.ImageCache.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37256)))
         Support.WeirHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37260) <> 0)
-        Support.TaxHolder.Invoke(Support.ProtectedSelfHolder125.Invoke(Support.Holder102.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView))), CType(Support.ResourceReader.ReadInt32(37264), WordWrap))
+        Support.TaxHolder.Invoke(Support.TextOptionsReader.Invoke(Support.RowAppearanceGetter.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView))), CType(Support.ResourceReader.ReadInt32(37264), WordWrap))
         ' DefaultBoolean has a third state, Default, which leaves the choice to the grid. The
         ' plain Boolean flags elsewhere can only be True or False.
         Support.PagerHolder.Invoke(Support.DepartmentHolder.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37268), DefaultBoolean))
-        Support.InstanceHolder138.Invoke(Support.DepartmentHolder.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37272), DefaultBoolean))
+        Support.HorizontalLinesSetter.Invoke(Support.DepartmentHolder.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37272), DefaultBoolean))
         Support.TernHolder.Invoke(Support.DepartmentHolder.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37276) <> 0)
-        Support.ProtectedSelfHolder084.Invoke(grdCustDetQuotationView, CType(Support.ResourceReader.ReadInt32(37280), DrawFocusRectStyle))
-        Support.ProtectedSelfHolder011.Invoke(Support.BarcodeScanner.Invoke(Support.Holder096.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView))), Support.ResourceReader.ReadInt32(37284) <> 0)
-        Support.Holder094.Invoke(Support.QuailHolder.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37288) <> 0)
+        Support.FocusRectStyleSetter.Invoke(grdCustDetQuotationView, CType(Support.ResourceReader.ReadInt32(37280), DrawFocusRectStyle))
+        Support.UseFontSetter.Invoke(Support.BarcodeScanner.Invoke(Support.EvenRowAppearanceGetter.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView))), Support.ResourceReader.ReadInt32(37284) <> 0)
+        Support.FocusedCellAppearanceSetter.Invoke(Support.QuailHolder.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37288) <> 0)
         Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37292) <> 0)
-        Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37296), GroupFooterShowMode))
+        Support.GroupFooterModeSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37296), GroupFooterShowMode))
     End Sub
 #End Region
 

@@ -18,7 +18,7 @@ Partial Public Class frmCustomer
     ''' ResourceReader, so changing a column means changing those stored values.
     ''' </summary>
     Private Sub InitializeGridColumns()
-        Dim column As GridColumn = SharedHolder129.Create()
+        Dim column As GridColumn = GridColumnFactory.Invoke()
         CostCenters.Invoke(UnitHolder.Invoke(CustomerView))
 
         ' Each block has the same order: get a column for a field name, set its caption, then its
@@ -29,30 +29,30 @@ Partial Public Class frmCustomer
         ' CType to an enum does not check the value, so a stored integer outside UnboundColumnType
         ' is passed on unchanged.
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37300), UnboundColumnType))
-        Dim columnIndex As Integer = Holder036.Invoke(UnitHolder.Invoke(CustomerView), column)
+        Dim columnIndex As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(CustomerView), column)
         ' Any nonzero stored integer shows the column; only zero hides it.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37304) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(14163))
-        SlotHolder145.Invoke(column, StringTable2.GetString(14163))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(14163))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(43786))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37308), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37312) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(32563))
-        SlotHolder145.Invoke(column, StringTable2.GetString(32563))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(32563))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(32590))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37316), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37320) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(27406))
-        SlotHolder145.Invoke(column, StringTable2.GetString(27406))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(27406))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(27431))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37324), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37328) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(32635))
-        SlotHolder145.Invoke(column, StringTable2.GetString(32635))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(32635))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(12258))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37332), UnboundColumnType))
         Dim mainView, currentView, targetView As GridView
@@ -67,13 +67,13 @@ Partial Public Class frmCustomer
         End If
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53461))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53461))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53461))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(67197))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37348), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37352) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53476))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53476))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53476))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(68393))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37356), UnboundColumnType))
         ' Recomputed against this column's own stored integer, so each flag-dependent column can
@@ -86,13 +86,13 @@ Partial Public Class frmCustomer
         End If
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53512))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53512))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53512))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44533))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37372), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37376) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(68412))
-        SlotHolder145.Invoke(column, StringTable2.GetString(68412))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(68412))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44430))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37380), UnboundColumnType))
         ' Same check as above with this column's own compare value and visibility values.
@@ -104,13 +104,13 @@ Partial Public Class frmCustomer
         End If
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53590))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53590))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53590))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44375))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37396), UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37400) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(CustomerView), StringTable2.GetString(53628))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53628))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53628))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44755))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(37404), UnboundColumnType))
         ' Same check as above for the last flag-dependent column.
@@ -123,43 +123,43 @@ Partial Public Class frmCustomer
 
         ' The grid's main view, treated as a GridView. The option settings below use it before
         ' they turn to CustomerView.
-        mainView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(CustomerGrid))
-        SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37420)))
+        mainView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(CustomerGrid))
+        DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37420)))
         currentView = mainView
         DeliveryRoutes.Invoke(DepartmentHolder.Invoke(currentView), ResourceReader.ReadInt32(37424) <> 0)
-        Holder006.Invoke(ProtectedSelfHolder123.Invoke(currentView), ResourceReader.ReadInt32(37428) <> 0)
+        GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(currentView), ResourceReader.ReadInt32(37428) <> 0)
         SupplierHolder.Invoke(AppointmentHolder.Invoke(currentView), ResourceReader.ReadInt32(37432) <> 0)
         TableOrders.Invoke(AppointmentHolder.Invoke(currentView), ResourceReader.ReadInt32(37436) <> 0)
-        currentView = GridHolder4.Grid
+        currentView = SharedGridViewHolder.Grid
 
         targetView = CustomerView
         ' Every font here uses the family from StringTable2 entry 538. Size and style are read
         ' separately for each appearance, so one appearance can change without affecting the
         ' others.
-        Holder032.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37440), CType(ResourceReader.ReadInt32(37444), FontStyle)))
+        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37440), CType(ResourceReader.ReadInt32(37444), FontStyle)))
         AutoWidthSetter.Invoke(targetView, ResourceReader.ReadInt32(37448))
         ImportReader.Invoke(targetView, ResourceReader.ReadInt32(37452))
-        Holder032.Invoke(Holder079.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37456), CType(ResourceReader.ReadInt32(37460), FontStyle)))
-        Holder032.Invoke(Holder121.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37464), CType(ResourceReader.ReadInt32(37468), FontStyle)))
+        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37456), CType(ResourceReader.ReadInt32(37460), FontStyle)))
+        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37464), CType(ResourceReader.ReadInt32(37468), FontStyle)))
         ' Unlike the three fonts above, this one and the next two get only a size and keep the
         ' default style.
-        Holder032.Invoke(ChequeHolder2.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37472)))
-        Holder032.Invoke(Holder1002.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37476)))
+        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37472)))
+        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37476)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37480)))
         WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(targetView), ResourceReader.ReadInt32(37484) <> 0)
         ' WordWrap, DefaultBoolean, DrawFocusRectStyle and GroupFooterShowMode are all cast from
         ' stored integers without range checks, so those stored values must be valid members.
-        TaxHolder.Invoke(ProtectedSelfHolder125.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(targetView))), CType(ResourceReader.ReadInt32(37488), WordWrap))
+        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView))), CType(ResourceReader.ReadInt32(37488), WordWrap))
         ' With DefaultBoolean, Default leaves the view's own behaviour in place; only True or
         ' False overrides it.
         PagerHolder.Invoke(DepartmentHolder.Invoke(targetView), CType(ResourceReader.ReadInt32(37492), DefaultBoolean))
-        InstanceHolder138.Invoke(DepartmentHolder.Invoke(targetView), CType(ResourceReader.ReadInt32(37496), DefaultBoolean))
+        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(targetView), CType(ResourceReader.ReadInt32(37496), DefaultBoolean))
         TernHolder.Invoke(DepartmentHolder.Invoke(targetView), ResourceReader.ReadInt32(37500) <> 0)
-        ProtectedSelfHolder084.Invoke(targetView, CType(ResourceReader.ReadInt32(37504), DrawFocusRectStyle))
-        ProtectedSelfHolder011.Invoke(BarcodeScanner.Invoke(Holder096.Invoke(InstanceHolder092.Invoke(targetView))), ResourceReader.ReadInt32(37508) <> 0)
-        Holder094.Invoke(QuailHolder.Invoke(targetView), ResourceReader.ReadInt32(37512) <> 0)
+        FocusRectStyleSetter.Invoke(targetView, CType(ResourceReader.ReadInt32(37504), DrawFocusRectStyle))
+        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView))), ResourceReader.ReadInt32(37508) <> 0)
+        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(targetView), ResourceReader.ReadInt32(37512) <> 0)
         YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(targetView), ResourceReader.ReadInt32(37516) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(targetView), CType(ResourceReader.ReadInt32(37520), GroupFooterShowMode))
-        targetView = GridHolder4.Grid
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(targetView), CType(ResourceReader.ReadInt32(37520), GroupFooterShowMode))
+        targetView = SharedGridViewHolder.Grid
     End Sub
 End Class

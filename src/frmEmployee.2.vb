@@ -8,14 +8,14 @@ Partial Public Class frmEmployee
     Private Sub HandleEmployeeLoad(sender As Object, e As EventArgs) Handles Me.Load
         FuelHolder.Invoke(LocaleHolder.Invoke(StringTable2.GetString(538), ResourceReader.ReadSingle(41588), CType(ResourceReader.ReadInt32(41592), FontStyle), CType(ResourceReader.ReadInt32(41596), GraphicsUnit), CByte(ResourceReader.ReadInt32(41600))))
         If AppFlags.WorkspaceMode Then
-            Holder069.Apply(Me.SearchPanel, ResourceReader.ReadInt32(41604) <> 0)
+            VisibleFlagSetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41604) <> 0)
             VesperHolder.Apply(Me, ResourceReader.ReadInt32(41608) <> 0)
-            Holder049.Apply(Me, ResourceReader.ReadInt32(41612) <> 0)
+            ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41612) <> 0)
         Else
             TerminalLock.Apply(Me, CType(ResourceReader.ReadInt32(41616), DockStyle))
             DimensionHolder.Apply(Me, CType(ResourceReader.ReadInt32(41620), FormBorderStyle))
-            Holder069.Apply(Me.SearchPanel, ResourceReader.ReadInt32(41624) <> 0)
-            Holder049.Apply(Me, ResourceReader.ReadInt32(41628) <> 0)
+            VisibleFlagSetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41624) <> 0)
+            ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41628) <> 0)
             VesperHolder.Apply(Me, ResourceReader.ReadInt32(41632) <> 0)
             DrinkHolder.Apply(Me, ResourceReader.ReadInt32(41636) <> 0)
         End If
@@ -24,7 +24,7 @@ Partial Public Class frmEmployee
         DiscountRule.Apply(Me.pnlHeader, YearEndHolder.Invoke())
     End Sub
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        SlotHolder062.Apply(Me) : XericHolder.Invoke(Me)
+        ObjectDisposer.Invoke(Me) : XericHolder.Invoke(Me)
     End Sub
     Private Sub RefreshEmployeeList(Optional ByVal bysearch As Boolean = False, Optional ByVal FilterValue As Long = 0)
         DatabaseModule.SqlText = StringTable2.GetString(76141)
@@ -63,17 +63,17 @@ Partial Public Class frmEmployee
         End If
         Try
             IsMatch = CInt(YewHolder.Apply(DatabaseModule.Connection)) = ResourceReader.ReadInt32(41716)
-            If IsMatch Then Holder081.Apply(DatabaseModule.Connection)
+            If IsMatch Then ConnectionOpener.Invoke(DatabaseModule.Connection)
             DatabaseModule.Command = JuniperHolder.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
-            Reader = ProtectedSelfHolder095.Apply(DatabaseModule.Command)
-            Dta = SelfHolder137.Invoke()
+            Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
+            Dta = DataTableFactory.Invoke()
             PasswordPolicy.Apply(Dta, Reader)
             GridBinder.Apply(Me.gridEmployees, Dta)
             Dim CountLabel As Label = Me.lblActive
             Dim CountPrefix As String = StringTable2.GetString(29531)
             RowCount = DiscountRules.Apply(CommentHolder.Apply(Dta))
-            ModuleHolder.Apply(CountLabel, InstanceHolder095.Invoke(CountPrefix, SelfHolder062.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
-            InstanceHolder062.Apply(Dta)
+            ModuleHolder.Apply(CountLabel, InstanceHolder095.Invoke(CountPrefix, ValueFormatter.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
+            ResourceDisposer.Invoke(Dta)
             GridView1 = Me.EmployeeView
             ProtectedSelfHolder090.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41720)), StringTable2.GetString(11660))
             ReceiptPrinter2.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41724)), ResourceReader.ReadInt32(41728) <> 0)
@@ -84,11 +84,11 @@ Partial Public Class frmEmployee
             ProtectedSelfHolder090.Apply(CypressHolder.Apply(UnitHolder.Apply(GridView1), StringTable2.GetString(77608)), StringTable2.GetString(77619))
             ReceiptPrinter2.Apply(CypressHolder.Apply(UnitHolder.Apply(GridView1), StringTable2.GetString(77640)), ResourceReader.ReadInt32(41736) <> 0)
             ReceiptPrinter2.Apply(CypressHolder.Apply(UnitHolder.Apply(GridView1), StringTable2.GetString(65125)), ResourceReader.ReadInt32(41740) <> 0)
-            GridView1 = GridHolder4.Grid
+            GridView1 = SharedGridViewHolder.Grid
         Catch ex As Exception
             If Reader IsNot Nothing AndAlso Not Reader.IsClosed Then ReaderCloser.Invoke(Reader)
             Dim AnswerData As System.Windows.Forms.DialogResult = CashDrawerLog.Invoke(ConsignmentHolder.Apply(ex))
         End Try
-        Holder114.Apply(Me.ucCl1)
+        TextResetter.Invoke(Me.ucCl1)
     End Sub
 End Class

@@ -4,42 +4,42 @@ Partial Class frmEmployee
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub ConfigureGridLayout()
-        Dim mainView As DevExpress.XtraGrid.Views.Grid.GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(Me.grdEmployee))
+        Dim mainView As DevExpress.XtraGrid.Views.Grid.GridView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(Me.grdEmployee))
         ' All fonts in this method take their family name from string entry 538, so changing that
         ' entry changes every font on both views.
-        SlotHolder068.Execute(SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41856)))
+        DefaultAppearanceFontSetter.Create(SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41856)))
         Dim target As DevExpress.XtraGrid.Views.Grid.GridView = mainView
         ' Every flag here is stored as an Int32, and any nonzero value means True. The offsets
         ' step by four, one 4-byte value each, so adding or removing a setting shifts every later
         ' offset.
         DeliveryRoutes.Invoke(DepartmentHolder.Invoke(target), ResourceReader.ReadInt32(41860) <> 0)
-        Holder006.Invoke(ProtectedSelfHolder123.Invoke(target), ResourceReader.ReadInt32(41864) <> 0)
+        GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(target), ResourceReader.ReadInt32(41864) <> 0)
         SupplierHolder.Invoke(AppointmentHolder.Invoke(target), ResourceReader.ReadInt32(41868) <> 0)
         TableOrders.Invoke(AppointmentHolder.Invoke(target), ResourceReader.ReadInt32(41872) <> 0)
-        target = GridHolder4.Grid
+        target = SharedGridViewHolder.Grid
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Me.gvEmployee
         ' The stored integer is cast to FontStyle flags, so it can combine several styles.
-        Holder032.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41876), CType(ResourceReader.ReadInt32(41880), FontStyle)))
+        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41876), CType(ResourceReader.ReadInt32(41880), FontStyle)))
         AutoWidthSetter.Invoke(view, ResourceReader.ReadInt32(41884))
         ImportReader.Invoke(view, ResourceReader.ReadInt32(41888))
-        Holder032.Invoke(Holder079.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41892), CType(ResourceReader.ReadInt32(41896), FontStyle)))
-        Holder032.Invoke(Holder121.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41900), CType(ResourceReader.ReadInt32(41904), FontStyle)))
-        Holder032.Invoke(ChequeHolder2.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41908)))
-        Holder032.Invoke(Holder1002.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41912)))
+        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41892), CType(ResourceReader.ReadInt32(41896), FontStyle)))
+        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41900), CType(ResourceReader.ReadInt32(41904), FontStyle)))
+        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41908)))
+        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41912)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41916)))
         WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41920) <> 0)
         ' CType does not check the integer against WordWrap, so an undefined number is set without
         ' any error.
-        TaxHolder.Invoke(ProtectedSelfHolder125.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(view))), CType(ResourceReader.ReadInt32(41924), DevExpress.Utils.WordWrap))
+        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), CType(ResourceReader.ReadInt32(41924), DevExpress.Utils.WordWrap))
         ' DefaultBoolean also allows Default, not just True or False.
         PagerHolder.Invoke(DepartmentHolder.Invoke(view), CType(ResourceReader.ReadInt32(41928), DevExpress.Utils.DefaultBoolean))
-        InstanceHolder138.Invoke(DepartmentHolder.Invoke(view), CType(ResourceReader.ReadInt32(41932), DevExpress.Utils.DefaultBoolean))
+        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(view), CType(ResourceReader.ReadInt32(41932), DevExpress.Utils.DefaultBoolean))
         TernHolder.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(41936) <> 0)
-        ProtectedSelfHolder084.Invoke(view, CType(ResourceReader.ReadInt32(41940), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
-        ProtectedSelfHolder011.Invoke(BarcodeScanner.Invoke(Holder096.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(41944) <> 0)
-        Holder094.Invoke(QuailHolder.Invoke(view), ResourceReader.ReadInt32(41948) <> 0)
+        FocusRectStyleSetter.Invoke(view, CType(ResourceReader.ReadInt32(41940), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
+        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(41944) <> 0)
+        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(view), ResourceReader.ReadInt32(41948) <> 0)
         YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41952) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(view), CType(ResourceReader.ReadInt32(41956), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
-        view = GridHolder4.Grid
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(view), CType(ResourceReader.ReadInt32(41956), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
+        view = SharedGridViewHolder.Grid
     End Sub
 End Class

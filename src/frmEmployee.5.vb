@@ -24,7 +24,7 @@ Partial Public Class frmEmployee
     ''' each offset is read once.
     ''' </summary>
     Private Sub ConfigureGridColumns()
-        Dim column As GridColumn = SharedHolder129.Create()
+        Dim column As GridColumn = GridColumnFactory.Invoke()
         CostCenters.Invoke(UnitHolder.Invoke(Me.gvEmployee))
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11660))
@@ -33,89 +33,89 @@ Partial Public Class frmEmployee
         ' the column unchanged rather than failing here. The same holds for the HorzAlignment,
         ' WordWrap, DefaultBoolean, DrawFocusRectStyle and GroupFooterShowMode casts below.
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41960), DevExpress.Data.UnboundColumnType))
-        Dim index1 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        Dim index1 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ' Any nonzero stored value turns the flag on; only zero gives False.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41964) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77712))
-        SlotHolder145.Invoke(column, StringTable2.GetString(77712))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77712))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(43537))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41968), DevExpress.Data.UnboundColumnType))
-        Dim index2 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        Dim index2 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41972) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11681))
-        SlotHolder145.Invoke(column, StringTable2.GetString(11681))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(11681))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(75849))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41976), DevExpress.Data.UnboundColumnType))
-        Dim index3 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        Dim index3 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41980) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77570))
-        SlotHolder145.Invoke(column, StringTable2.GetString(77570))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77570))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(75912))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41984), DevExpress.Data.UnboundColumnType))
-        Dim index4 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        Dim index4 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41988) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77595))
-        SlotHolder145.Invoke(column, StringTable2.GetString(77595))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77595))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(77733))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41992), DevExpress.Data.UnboundColumnType))
-        ' Only this column and the next one set horizontal alignment, once through Holder57 and
-        ' once through Holder095. The other columns keep their default alignment.
-        ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder57.Invoke(column)), CType(ResourceReader.ReadInt32(41996), HorzAlignment))
-        ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder095.Invoke(column)), CType(ResourceReader.ReadInt32(42000), HorzAlignment))
-        Dim index5 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        ' Only this column and the next one set horizontal alignment, once through CellAppearanceGetter and
+        ' once through HeaderAppearanceGetter. The other columns keep their default alignment.
+        HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(41996), HorzAlignment))
+        HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(42000), HorzAlignment))
+        Dim index5 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(42004) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77608))
-        SlotHolder145.Invoke(column, StringTable2.GetString(77608))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77608))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(77619))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(42008), DevExpress.Data.UnboundColumnType))
-        ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder57.Invoke(column)), CType(ResourceReader.ReadInt32(42012), HorzAlignment))
-        ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder095.Invoke(column)), CType(ResourceReader.ReadInt32(42016), HorzAlignment))
-        Dim index6 As Integer = Holder036.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(42012), HorzAlignment))
+        HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(42016), HorzAlignment))
+        Dim index6 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(42020) <> 0)
 
         ' This view comes from gcEmployee and is set up here, apart from gvEmployee, which is set
         ' up below.
-        Dim mainView As GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(Me.gcEmployee))
-        SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42024)))
+        Dim mainView As GridView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(Me.gcEmployee))
+        DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42024)))
         Dim view As GridView = mainView
         DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(42028) <> 0)
-        Holder006.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(42032) <> 0)
+        GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(42032) <> 0)
         SupplierHolder.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(42036) <> 0)
         TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(42040) <> 0)
-        view = GridHolder4.Grid
+        view = SharedGridViewHolder.Grid
 
         Dim gridView As GridView = Me.gvEmployee
         ' Every font in this method uses the family from StringTable2 entry 538, so that one entry
         ' sets the typeface of the whole list. Sizes come from ReadSingle and styles from
         ' ReadInt32.
-        Holder032.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42044), CType(ResourceReader.ReadInt32(42048), FontStyle)))
+        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42044), CType(ResourceReader.ReadInt32(42048), FontStyle)))
         AutoWidthSetter.Invoke(gridView, ResourceReader.ReadInt32(42052))
         ImportReader.Invoke(gridView, ResourceReader.ReadInt32(42056))
-        Holder032.Invoke(Holder079.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42060), CType(ResourceReader.ReadInt32(42064), FontStyle)))
-        Holder032.Invoke(Holder121.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42068), CType(ResourceReader.ReadInt32(42072), FontStyle)))
+        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42060), CType(ResourceReader.ReadInt32(42064), FontStyle)))
+        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42068), CType(ResourceReader.ReadInt32(42072), FontStyle)))
         ' SharedHolder015 is given only a family and a size, with no style argument, unlike the
         ' FontFactory calls above.
-        Holder032.Invoke(ChequeHolder2.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42076)))
-        Holder032.Invoke(Holder1002.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42080)))
+        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42076)))
+        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42080)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42084)))
         WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42088) <> 0)
-        TaxHolder.Invoke(ProtectedSelfHolder125.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(gridView))), CType(ResourceReader.ReadInt32(42092), WordWrap))
+        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), CType(ResourceReader.ReadInt32(42092), WordWrap))
         ' DefaultBoolean.Default leaves the choice to the inherited setting instead of forcing
         ' True or False.
         PagerHolder.Invoke(DepartmentHolder.Invoke(gridView), CType(ResourceReader.ReadInt32(42096), DefaultBoolean))
-        InstanceHolder138.Invoke(DepartmentHolder.Invoke(gridView), CType(ResourceReader.ReadInt32(42100), DefaultBoolean))
+        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(gridView), CType(ResourceReader.ReadInt32(42100), DefaultBoolean))
         TernHolder.Invoke(DepartmentHolder.Invoke(gridView), ResourceReader.ReadInt32(42104) <> 0)
-        ProtectedSelfHolder084.Invoke(gridView, CType(ResourceReader.ReadInt32(42108), DrawFocusRectStyle))
-        ProtectedSelfHolder011.Invoke(BarcodeScanner.Invoke(Holder096.Invoke(InstanceHolder092.Invoke(gridView))), ResourceReader.ReadInt32(42112) <> 0)
-        Holder094.Invoke(QuailHolder.Invoke(gridView), ResourceReader.ReadInt32(42116) <> 0)
+        FocusRectStyleSetter.Invoke(gridView, CType(ResourceReader.ReadInt32(42108), DrawFocusRectStyle))
+        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), ResourceReader.ReadInt32(42112) <> 0)
+        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(gridView), ResourceReader.ReadInt32(42116) <> 0)
         YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42120) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(gridView), CType(ResourceReader.ReadInt32(42124), GroupFooterShowMode))
-        gridView = GridHolder4.Grid
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gridView), CType(ResourceReader.ReadInt32(42124), GroupFooterShowMode))
+        gridView = SharedGridViewHolder.Grid
     End Sub
 
 End Class

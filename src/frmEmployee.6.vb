@@ -26,7 +26,7 @@ Partial Public Class frmEmployee
         Dim lstrInstructions As String()
 
         If _autoIdEnabled Then
-            _employeeId = CInt(Holder077.Invoke(_dataBase, StringTable2.GetString(78931)))
+            _employeeId = CInt(NewPrimaryKeyGetter.Invoke(_dataBase, StringTable2.GetString(78931)))
 
             lstrInstructions = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(42268))
             lstrInstructions(ResourceReader.ReadInt32(42272)) = StringTable2.GetString(79052)
@@ -46,9 +46,9 @@ Partial Public Class frmEmployee
             lstrInstructions(ResourceReader.ReadInt32(42328)) = StringTable2.GetString(22676)
             lstrInstructions(ResourceReader.ReadInt32(42332)) = CStr(Holder045.Invoke(txtSalary)).Replace("'", "''")
             lstrInstructions(ResourceReader.ReadInt32(42336)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42340)) = SharedHolder029.InvokeStatic(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
+            lstrInstructions(ResourceReader.ReadInt32(42340)) = DateFormatter.Invoke(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
             lstrInstructions(ResourceReader.ReadInt32(42344)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42348)) = SharedHolder029.InvokeStatic(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
+            lstrInstructions(ResourceReader.ReadInt32(42348)) = DateFormatter.Invoke(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
             lstrInstructions(ResourceReader.ReadInt32(42352)) = StringTable2.GetString(22676)
             lstrInstructions(ResourceReader.ReadInt32(42356)) = SelfHolder007.InvokeStatic(RecordStore.Flags.Active)
             lstrInstructions(ResourceReader.ReadInt32(42360)) = StringTable2.GetString(22676)
@@ -73,7 +73,7 @@ Partial Public Class frmEmployee
             lstrInstructions(ResourceReader.ReadInt32(42424)) = StringTable2.GetString(79638)
             lstrInstructions(ResourceReader.ReadInt32(42428)) = CStr(Holder045.Invoke(txtSalary)).Replace("'", "''")
             lstrInstructions(ResourceReader.ReadInt32(42432)) = StringTable2.GetString(61327)
-            lstrInstructions(ResourceReader.ReadInt32(42436)) = SharedHolder029.InvokeStatic(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
+            lstrInstructions(ResourceReader.ReadInt32(42436)) = DateFormatter.Invoke(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
             lstrInstructions(ResourceReader.ReadInt32(42440)) = StringTable2.GetString(61368)
             lstrInstructions(ResourceReader.ReadInt32(42444)) = SelfHolder007.InvokeStatic(RecordStore.Flags.Active)
             lstrInstructions(ResourceReader.ReadInt32(42448)) = StringTable2.GetString(79665)
@@ -92,7 +92,7 @@ Partial Public Class frmEmployee
         ConfigureGridColumns()
         SetControlsEnabled(ResourceReader.ReadInt32(42472) <> 0)
         Holder029.Invoke(btnSave, ResourceReader.ReadInt32(42476) <> 0)
-        SlotHolder052.Invoke(btnSave, ResourceReader.ReadInt32(42480) <> 0)
+        ControlVisibilitySetter.Invoke(btnSave, ResourceReader.ReadInt32(42480) <> 0)
 
     End Sub
 
@@ -100,12 +100,12 @@ Partial Public Class frmEmployee
         ConfigureGridColumns()
         GridBinder.Invoke(grdEmployees, LoadEmployeeTable(ResourceReader.ReadInt32(42484) <> 0, ResourceReader.ReadInt32(42488)))
         YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(gvEmployees), ResourceReader.ReadInt32(42492) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42496), GroupFooterShowMode))
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42496), GroupFooterShowMode))
 
-        Dim lcolAmount As GridColumn = SharedHolder129.InvokeStatic()
+        Dim lcolAmount As GridColumn = GridColumnFactory.Invoke()
         lcolAmount = CypressHolder.Invoke(UnitHolder.Invoke(gvEmployees), StringTable2.GetString(77712))
-        SummaryTypeSetter.Invoke(Holder003.Invoke(lcolAmount), CType(ResourceReader.ReadInt32(42500), SummaryItemType))
-        ScheduleHolder.Invoke(Holder003.Invoke(lcolAmount), StringTable2.GetString(31559))
+        SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), CType(ResourceReader.ReadInt32(42500), SummaryItemType))
+        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), StringTable2.GetString(31559))
 
         Dim lobjGroupSummary As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
     End Sub

@@ -37,16 +37,16 @@ Partial Public Class frmEmployee
         If flag Then
             Support.DatabaseModule.SqlText = Support.DayHolder.Run(Support.StringTable2.GetString(18980), Support.SelfHolder007.Run(Support.RecordStore.Defaults.ActiveId))
             table = Support.DataAccess.Invoke(_dataBase, Support.DatabaseModule.SqlText, Support.StringTable2.GetString(53684), Support.StringTable2.GetString(53893), Support.StringTable2.GetString(54088), Support.StringTable2.GetString(54366))
-            numberPrefix = Support.SelfHolder134.Invoke(Support.SlotHolder122.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42572)), Support.ResourceReader.ReadInt32(42576)))
+            numberPrefix = Support.SelfHolder134.Invoke(Support.RowItemReader.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42572)), Support.ResourceReader.ReadInt32(42576)))
             ' The separator and the year part start empty, so a disabled option simply drops out
             ' of the joined number.
             separator = ""
-            flag = Support.Holder03.Run(Support.SlotHolder122.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42580)), Support.ResourceReader.ReadInt32(42584)))
+            flag = Support.ObjectToBooleanConverter.Invoke(Support.RowItemReader.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42580)), Support.ResourceReader.ReadInt32(42584)))
             If flag Then separator = Support.StringTable2.GetString(3428)
             yearPart = ""
-            flag = Support.Holder03.Run(Support.SlotHolder122.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42588)), Support.ResourceReader.ReadInt32(42592)))
+            flag = Support.ObjectToBooleanConverter.Invoke(Support.RowItemReader.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42588)), Support.ResourceReader.ReadInt32(42592)))
             If flag Then
-                yearValue = Support.Holder48.Run(Support.Formatter.Run(Support.SlotHolder026.Run(Support.WalnutHolder.Run(), Support.StringTable2.GetString(19164)), Support.ResourceReader.ReadInt32(42596)))
+                yearValue = Support.TextToIntegerConverter.Invoke(Support.Formatter.Run(Support.SlotHolder026.Run(Support.WalnutHolder.Run(), Support.StringTable2.GetString(19164)), Support.ResourceReader.ReadInt32(42596)))
                 ' Years below the stored threshold get a fixed offset added before being formatted
                 ' to the stored width.
                 flag = yearValue < Support.ResourceReader.ReadInt32(42600)
@@ -55,14 +55,14 @@ Partial Public Class frmEmployee
             End If
             ' CByte raises an OverflowException when the stored digit count falls outside 0 to
             ' 255.
-            digits = CByte(Support.Holder23.Run(Support.SelfHolder134.Invoke(Support.SlotHolder122.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42612)), Support.ResourceReader.ReadInt32(42616)))))
+            digits = CByte(Support.ValueToDoubleConverter.Invoke(Support.SelfHolder134.Invoke(Support.RowItemReader.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42612)), Support.ResourceReader.ReadInt32(42616)))))
             ' The shared SqlText is overwritten here, so the settings query from above is no
             ' longer held there.
             Support.DatabaseModule.SqlText = Support.StringTable2.GetString(79708)
             ' The number is the prefix, then the separator and the year part (either may be
             ' empty), then the sequence from the second query, formatted with the stored digit
             ' count.
-            Support.SlotHolder075.Invoke(txtEmployeeNumber, Support.SharedHolder138.Run(numberPrefix, separator, yearPart, Support.Formatter.Run(Support.DayHolder.Run(Support.StringTable2.GetString(19502), Support.SlotHolder009.Run(Support.SlotHolder084.Invoke(_dataBase, Support.DatabaseModule.SqlText))), digits)))
+            Support.SlotHolder075.Invoke(txtEmployeeNumber, Support.SharedHolder138.Run(numberPrefix, separator, yearPart, Support.Formatter.Run(Support.DayHolder.Run(Support.StringTable2.GetString(19502), Support.SlotHolder009.Run(Support.NextAutoIdReader.Invoke(_dataBase, Support.DatabaseModule.SqlText))), digits)))
         Else
             Support.SlotHolder075.Invoke(txtEmployeeNumber, "")
         End If
@@ -80,9 +80,9 @@ Partial Public Class frmEmployee
             ' Only in quiet mode are rows counted. Above the stored limit a message is shown and
             ' the method returns before any control, the auto-number box or either lookup list is
             ' touched.
-            flag = Support.ProtectedSelfHolder081.Invoke(_dataBase, Support.DatabaseModule.SqlText) > Support.ResourceReader.ReadInt32(42620)
+            flag = Support.RecordCountReader.Invoke(_dataBase, Support.DatabaseModule.SqlText) > Support.ResourceReader.ReadInt32(42620)
             If flag Then
-                Support.SelfHolder112.Run(Support.StringTable2.GetString(79886), Support.StringTable2.GetString(9311), CType(Support.ResourceReader.ReadInt32(42624), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(42628), MessageBoxIcon))
+                Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(79886), Support.StringTable2.GetString(9311), CType(Support.ResourceReader.ReadInt32(42624), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(42628), MessageBoxIcon))
                 Exit Sub
             End If
         End If
@@ -91,7 +91,7 @@ Partial Public Class frmEmployee
         ' refilled.
         SetControlsEnabled(Support.ResourceReader.ReadInt32(42636) <> 0)
         Support.Holder029.Invoke(chkAutoNumber, Support.ResourceReader.ReadInt32(42640) <> 0)
-        Support.SlotHolder052.Invoke(chkAutoNumber, Support.ResourceReader.ReadInt32(42644) <> 0)
+        Support.ControlVisibilitySetter.Invoke(chkAutoNumber, Support.ResourceReader.ReadInt32(42644) <> 0)
         Support.ComboBoxLoader.Invoke(_comboBoxData, cboList1, Support.StringTable2.GetString(78546), Support.StringTable2.GetString(77570), Support.StringTable2.GetString(78569))
         Support.ComboBoxLoader.Invoke(_comboBoxData, cboList2, Support.StringTable2.GetString(78590), Support.StringTable2.GetString(77640), Support.StringTable2.GetString(78617))
         Support.Holder043.Invoke(txtEmployeeNumber)
@@ -114,7 +114,7 @@ Partial Public Class frmEmployee
             Support.SlotHolder075.Invoke(txtField2, "")
             Support.SlotHolder075.Invoke(txtField3, "")
             Support.SlotHolder075.Invoke(txtField4, "")
-            Support.Holder114.Invoke(ctlField5)
+            Support.TextResetter.Invoke(ctlField5)
             Support.AppearanceHelper.Invoke(cboList1, Support.ResourceReader.ReadInt32(42672))
             Support.AppearanceHelper.Invoke(cboList2, Support.ResourceReader.ReadInt32(42676))
             Support.Holder029.Invoke(txtEmployeeNumber, Support.ResourceReader.ReadInt32(42680) <> 0)
@@ -146,7 +146,7 @@ Partial Public Class frmEmployee
     Private Sub ResetControlStates(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         SetControlsEnabled(Support.ResourceReader.ReadInt32(42752) <> 0)
         Support.Holder029.Invoke(chkAutoNumber, Support.ResourceReader.ReadInt32(42756) <> 0)
-        Support.SlotHolder052.Invoke(chkAutoNumber, Support.ResourceReader.ReadInt32(42760) <> 0)
+        Support.ControlVisibilitySetter.Invoke(chkAutoNumber, Support.ResourceReader.ReadInt32(42760) <> 0)
     End Sub
 
 End Class

@@ -7,29 +7,29 @@ Partial Public Class frmEmployee
         ' Only a key matching the read value has its flag set from a read number and sends the
         ' shared string-table entry. Every other character gets its flag from IsWeekendDay on that
         ' same converted key.
-        If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42928) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42928) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(42932) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub CodeKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeNumber.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42936) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42936) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(42940) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub NameKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeLastName.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42944) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42944) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(42948) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -71,7 +71,7 @@ Partial Public Class frmEmployee
         ' reads DatabaseModule.UserName after the window shuts sees the chosen employee.
         If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
         Else
-            DatabaseModule.UserName = SharedHolder062.Execute(Holder067.Invoke(gvEmployee, ProtectedSelfHolder115.Invoke(gvEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
+            DatabaseModule.UserName = SharedHolder062.Execute(GridViewCellValueReader.Invoke(gvEmployee, SelectedRowHandlesReader.Invoke(gvEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
             FormCloser.Invoke(Me)
         End If
     End Sub
@@ -87,20 +87,20 @@ Partial Public Class frmEmployee
             ' rely on columns that already exist.
             GridBinder.Invoke(grdEmployee, BuildEmployeeTable(CByte(ResourceReader.ReadInt32(42988)), AppFlags.CurrentMode))
             ConfigureGridColumns2()
-            ProtectedSelfHolder094.Invoke(Me)
+            WindowCenterer.Invoke(Me)
             GridRefresher.Invoke(gvEmployee)
             CostCenters.Invoke(QuantityRounder.Invoke(gvEmployee))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gvEmployee), CType(ResourceReader.ReadInt32(42992), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gvEmployee), CType(ResourceReader.ReadInt32(42992), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             ' This summary sets only a field name and a summary type, with no display format and
             ' no column to show under.
-            Dim mGrpSummaryComm As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Execute()
-            Holder084.Invoke(mGrpSummaryComm, StringTable2.GetString(17178))
+            Dim mGrpSummaryComm As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(mGrpSummaryComm, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(mGrpSummaryComm, CType(ResourceReader.ReadInt32(42996), DevExpress.Data.SummaryItemType))
             Dim mCount0 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummaryComm)
 
-            Dim mGrpSummary As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Execute()
-            Holder084.Invoke(mGrpSummary, StringTable2.GetString(27584))
+            Dim mGrpSummary As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(mGrpSummary, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(mGrpSummary, CType(ResourceReader.ReadInt32(43000), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(mGrpSummary, StringTable2.GetString(31930))
             ' The column is looked up by the same string-table entry that names the summary's

@@ -14,7 +14,7 @@ Partial Public Class frmInvBillDetail
         Dim l_objValues As Object()
         '------------------------------------------
         If TundraHolder.Invoke(_database, DatabaseModule.SqlText) > ResourceReader.ReadInt32(49700) Then
-            l_intReturn = CByte(SharedHolder117.Execute(InstanceHolder095.Execute(StringTable2.GetString(91695), p_strBillNumber, StringTable2.GetString(91724)), StringTable2.GetString(91926), CType(ResourceReader.ReadInt32(49704), MessageBoxButtons), CType(ResourceReader.ReadInt32(49708), MessageBoxIcon), CType(ResourceReader.ReadInt32(49712), MessageBoxDefaultButton)))
+            l_intReturn = CByte(DefaultButtonMessageBoxShower.Invoke(InstanceHolder095.Execute(StringTable2.GetString(91695), p_strBillNumber, StringTable2.GetString(91724)), StringTable2.GetString(91926), CType(ResourceReader.ReadInt32(49704), MessageBoxButtons), CType(ResourceReader.ReadInt32(49708), MessageBoxIcon), CType(ResourceReader.ReadInt32(49712), MessageBoxDefaultButton)))
             If l_intReturn = ResourceReader.ReadInt32(49716) Then
                 SaveBillDetail = ResourceReader.ReadInt32(49720) <> 0
                 Exit Function
@@ -22,14 +22,14 @@ Partial Public Class frmInvBillDetail
         End If
         '-------------------
         DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(91967), p_strBillNumber, StringTable2.GetString(91652))
-        If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(49724) Then Holder081.Invoke(DatabaseModule.Connection)
+        If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(49724) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         l_cmdCommand = PlanHolder.Execute()
-        Holder49.Invoke(l_cmdCommand, DatabaseModule.Connection)
+        CommandConnectionSetter.Invoke(l_cmdCommand, DatabaseModule.Connection)
         StatusBarHolder.Invoke(l_cmdCommand, DatabaseModule.SqlText)
-        DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(l_cmdCommand)
+        DatabaseModule.Reader = CommandReaderExecutor.Invoke(l_cmdCommand)
         Try
         l_lngRowIndex = KestrelHolder.Invoke(dgvBillDetail)
-        InstanceHolder109.Invoke(DatabaseModule.Reader)
+        DataReaderAdvancer.Invoke(DatabaseModule.Reader)
         If RavenHolder.Invoke(DatabaseModule.Reader) Then
             l_blnFound = ResourceReader.ReadInt32(49728) <> 0
             For l_intRow = ResourceReader.ReadInt32(49732) To KestrelHolder.Invoke(dgvBillDetail) - ResourceReader.ReadInt32(49736) Step ResourceReader.ReadInt32(49756)
@@ -42,8 +42,8 @@ Partial Public Class frmInvBillDetail
             Next
             If If(l_blnFound, 1, 0) = ResourceReader.ReadInt32(49760) Then
                 If AppFlags.IsQuietMode AndAlso If(KestrelHolder.Invoke(dgvBillDetail) < ResourceReader.ReadInt32(49764), 1, 0) = ResourceReader.ReadInt32(49768) Then
-                    SelfHolder112.Execute(StringTable2.GetString(92373), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(49772), MessageBoxButtons), CType(ResourceReader.ReadInt32(49776), MessageBoxIcon))
-                    Holder114.Invoke(txtItemCode)
+                    MessageBoxPrompter.Invoke(StringTable2.GetString(92373), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(49772), MessageBoxButtons), CType(ResourceReader.ReadInt32(49776), MessageBoxIcon))
+                    TextResetter.Invoke(txtItemCode)
                     Holder043.Invoke(txtItemCode)
                     SaveBillDetail = ResourceReader.ReadInt32(49780) <> 0
                     Exit Function
@@ -51,16 +51,16 @@ Partial Public Class frmInvBillDetail
                 Dim l_rowCollection As DataGridViewRowCollection = Holder41.Invoke(dgvBillDetail)
                 l_objValues = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(49784))
                 l_objValues(ResourceReader.ReadInt32(49788)) = l_lngRowIndex
-                ProtectedSelfHolder130.Invoke(l_rowCollection, l_objValues)
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49792)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27322))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49796)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(17092))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49800)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(17178))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49804)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27452))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49808)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85210))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49812)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49816)), StringTable2.GetString(10638))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49820)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49824)), LedgerHolder.Execute(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85332))))
+                GridRowAdder.Invoke(l_rowCollection, l_objValues)
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49792)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27322))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49796)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(17092))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49800)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(17178))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49804)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27452))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49808)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85210))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49812)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49816)), StringTable2.GetString(10638))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49820)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49824)), LedgerHolder.Execute(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85332))))
                 CalculateBillTotals()
                 SaveBillDetail = ResourceReader.ReadInt32(49828) <> 0
             End If
@@ -70,7 +70,7 @@ Partial Public Class frmInvBillDetail
         '------------------------------------------
         Finally
             ReaderCloser.Invoke(DatabaseModule.Reader)
-            SlotHolder062.Invoke(l_cmdCommand)
+            ObjectDisposer.Invoke(l_cmdCommand)
         End Try
         SlotHolder075.Invoke(txtItemCode, "")
         Holder043.Invoke(txtItemCode)

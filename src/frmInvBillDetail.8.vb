@@ -11,7 +11,7 @@ Partial Public Class frmInvBillDetail
     ''' the fixed text around the fragment is used.
     ''' </summary>
     Private Sub LoadBillDetail(Optional ByVal sql As String = "")
-        Holder114.Invoke(txtNum)
+        TextResetter.Invoke(txtNum)
         ' Clears txtNum first, so it stays empty when the query returns no rows.
         ValueAssigner.Invoke(txtNum, "")
         DatabaseModule.SqlText = InstanceHolder095.Run(StringTable2.GetString(90102), sql, StringTable2.GetString(90350))
@@ -23,16 +23,16 @@ Partial Public Class frmInvBillDetail
             ' The connection call only runs when the first call returns the stored value.
             ' Otherwise the connection is used as it is.
             If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = Support.ConstantTable.ReadInt32(49228) Then
-                Holder081.Invoke(DatabaseModule.Connection)
+                ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
-            Holder49.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
+            CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
             StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
-            dtr = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            dtr = CommandReaderExecutor.Invoke(DatabaseModule.Command)
 
             ' Each row overwrites txtNum, so with several rows the last one read is what remains.
-            While InstanceHolder109.Invoke(dtr)
+            While DataReaderAdvancer.Invoke(dtr)
                 SlotHolder075.Invoke(txtNum, SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11681))))
-                ValueAssigner.Invoke(txtNum, CObj(Holder48.Run(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660))))))
+                ValueAssigner.Invoke(txtNum, CObj(TextToIntegerConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660))))))
             End While
         Catch exSql As Exception
             Dim result As DialogResult = CashDrawerLog.Run(ConsignmentHolder.Invoke(exSql))
@@ -41,7 +41,7 @@ Partial Public Class frmInvBillDetail
                 ReaderCloser.Invoke(dtr)
             End If
             If DatabaseModule.Command IsNot Nothing Then
-                SlotHolder062.Invoke(DatabaseModule.Command)
+                ObjectDisposer.Invoke(DatabaseModule.Command)
             End If
         End Try
     End Sub
@@ -73,8 +73,8 @@ Partial Public Class frmInvBillDetail
         Dim secondPart As String
         Dim useDate As Boolean
         Dim firstPart, yearPart As String
-        Dim table As System.Data.DataTable = WarehouseHolder2.Invoke(_database, DatabaseModule.SqlText, StringTable2.GetString(53771), StringTable2.GetString(53974), StringTable2.GetString(54163), StringTable2.GetString(54453), StringTable2.GetString(54275))
-        firstPart = SelfHolder134.Invoke(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49240)), Support.ConstantTable.ReadInt32(49244)))
+        Dim table As System.Data.DataTable = NumberingFormatReader.Invoke(_database, DatabaseModule.SqlText, StringTable2.GetString(53771), StringTable2.GetString(53974), StringTable2.GetString(54163), StringTable2.GetString(54453), StringTable2.GetString(54275))
+        firstPart = SelfHolder134.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49240)), Support.ConstantTable.ReadInt32(49244)))
         secondPart = ""
         Dim yearValue As Integer
         Dim datePart As String
@@ -82,24 +82,24 @@ Partial Public Class frmInvBillDetail
         Dim emptyDatePart, datePart2 As String
         Dim yearValue3 As Integer
         Dim parts As String()
-        If Holder03.Run(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49248)), Support.ConstantTable.ReadInt32(49252))) Then
+        If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49248)), Support.ConstantTable.ReadInt32(49252))) Then
             secondPart = StringTable2.GetString(3428)
         End If
         yearPart = ""
-        If Holder03.Run(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49256)), Support.ConstantTable.ReadInt32(49260))) Then
-            yearValue = Holder48.Run(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49264)))
+        If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49256)), Support.ConstantTable.ReadInt32(49260))) Then
+            yearValue = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49264)))
             If yearValue < Support.ConstantTable.ReadInt32(49268) Then
                 yearValue = yearValue + Support.ConstantTable.ReadInt32(49272)
             End If
             yearPart = Formatter.Run(SelfHolder007.Run(yearValue), Support.ConstantTable.ReadInt32(49276))
         End If
         ' CByte raises an OverflowException when the stored length is outside 0 to 255.
-        lengthValue = CByte(Holder23.Run(SelfHolder134.Invoke(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49280)), Support.ConstantTable.ReadInt32(49284)))))
-        useDate = Holder0802.Run(SelfHolder134.Invoke(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49288)), Support.ConstantTable.ReadInt32(49292))))
+        lengthValue = CByte(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49280)), Support.ConstantTable.ReadInt32(49284)))))
+        useDate = TextToBooleanConverter.Invoke(SelfHolder134.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49288)), Support.ConstantTable.ReadInt32(49292))))
         ' When dates are used, the query is filtered on both the formatted date and the year. The
         ' result is made from prefix, optional part, year, date and counter, in that order.
         If useDate Then
-            yearValue2 = Holder48.Run(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49296)))
+            yearValue2 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49296)))
             If yearValue2 < Support.ConstantTable.ReadInt32(49300) Then
                 yearValue2 = yearValue2 + Support.ConstantTable.ReadInt32(49304)
             End If
@@ -121,18 +121,18 @@ Partial Public Class frmInvBillDetail
             parts(Support.ConstantTable.ReadInt32(49360)) = datePart
             ' The fetched counter is formatted with lengthValue, so the stored length setting
             ' controls this part.
-            parts(Support.ConstantTable.ReadInt32(49364)) = Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(SlotHolder084.Invoke(_database, DatabaseModule.SqlText))), lengthValue)
+            parts(Support.ConstantTable.ReadInt32(49364)) = Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(NextAutoIdReader.Invoke(_database, DatabaseModule.SqlText))), lengthValue)
             SlotHolder075.Invoke(txtFodec, SharedHolder031.Run(parts))
         Else
             ' This branch filters on the year only, and the number leaves out any date part.
             If (If(SlotHolder106.Run(yearPart, "", Support.ConstantTable.ReadInt32(49368) <> 0) = Support.ConstantTable.ReadInt32(49372), 1, 0) = Support.ConstantTable.ReadInt32(49376)) And (If(useDate, 1, 0) = Support.ConstantTable.ReadInt32(49380)) Then
                 DatabaseModule.SqlText = InstanceHolder095.Run(StringTable2.GetString(90725), yearPart, StringTable2.GetString(19731))
-                SlotHolder075.Invoke(txtFodec, SharedHolder138.Run(firstPart, secondPart, yearPart, Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(SlotHolder084.Invoke(_database, DatabaseModule.SqlText))), lengthValue)))
+                SlotHolder075.Invoke(txtFodec, SharedHolder138.Run(firstPart, secondPart, yearPart, Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(NextAutoIdReader.Invoke(_database, DatabaseModule.SqlText))), lengthValue)))
             Else
                 datePart2 = QrCodeHolder.Run(StringDateHelpers.FormatDateLong(WalnutHolder.Run()), Support.ConstantTable.ReadInt32(49384))
                 datePart2 = Formatter.Run(DayHolder.Run(StringTable2.GetString(19181), datePart2), Support.ConstantTable.ReadInt32(49388))
                 emptyDatePart = StringTable2.GetString(19181)
-                yearValue3 = Holder48.Run(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49392)))
+                yearValue3 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49392)))
                 If yearValue3 < Support.ConstantTable.ReadInt32(49396) Then
                     yearValue3 = yearValue3 + Support.ConstantTable.ReadInt32(49400)
                 End If
@@ -147,7 +147,7 @@ Partial Public Class frmInvBillDetail
                     parts(Support.ConstantTable.ReadInt32(49424)) = yearPart
                     parts(Support.ConstantTable.ReadInt32(49428)) = StringTable2.GetString(19731)
                     DatabaseModule.SqlText = SharedHolder031.Run(parts)
-                    SlotHolder075.Invoke(txtFodec, SharedHolder138.Run(firstPart, secondPart, datePart2, Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(SlotHolder084.Invoke(_database, DatabaseModule.SqlText))), lengthValue)))
+                    SlotHolder075.Invoke(txtFodec, SharedHolder138.Run(firstPart, secondPart, datePart2, Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(NextAutoIdReader.Invoke(_database, DatabaseModule.SqlText))), lengthValue)))
                 Else
                     ' Without dates, the query gets an empty date part, and the number is built
                     ' from prefix, optional part and counter only.
@@ -158,7 +158,7 @@ Partial Public Class frmInvBillDetail
                     parts(Support.ConstantTable.ReadInt32(49448)) = yearPart
                     parts(Support.ConstantTable.ReadInt32(49452)) = StringTable2.GetString(19731)
                     DatabaseModule.SqlText = SharedHolder031.Run(parts)
-                    SlotHolder075.Invoke(txtFodec, InstanceHolder095.Run(firstPart, secondPart, Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(SlotHolder084.Invoke(_database, DatabaseModule.SqlText))), lengthValue)))
+                    SlotHolder075.Invoke(txtFodec, InstanceHolder095.Run(firstPart, secondPart, Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(NextAutoIdReader.Invoke(_database, DatabaseModule.SqlText))), lengthValue)))
                 End If
             End If
         End If

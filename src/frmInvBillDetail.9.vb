@@ -14,21 +14,21 @@ Partial Public Class frmInvBillDetail
         Dim lZatca As Boolean
         Dim cLine1 As String
         Dim cLine2 As String
-        Dim dtfirst As DataTable = WarehouseHolder2.Execute(_database, DatabaseModule.SqlText, StringTable2.GetString(53771), StringTable2.GetString(53974), StringTable2.GetString(54163), StringTable2.GetString(54453), StringTable2.GetString(54275))
-        cLine1 = SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49456)), ResourceReader.ReadInt32(49460)))
+        Dim dtfirst As DataTable = NumberingFormatReader.Invoke(_database, DatabaseModule.SqlText, StringTable2.GetString(53771), StringTable2.GetString(53974), StringTable2.GetString(54163), StringTable2.GetString(54453), StringTable2.GetString(54275))
+        cLine1 = SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49456)), ResourceReader.ReadInt32(49460)))
         ' Empty by default, so the title adds nothing when its flag is off.
         cTitle = ""
         Dim nYear As Integer
         Dim [cDate] As String
         Dim nDay As Integer
         Dim aParts As String()
-        Dim lTest As Boolean = Holder03.Invoke(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49464)), ResourceReader.ReadInt32(49468)))
+        Dim lTest As Boolean = ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49464)), ResourceReader.ReadInt32(49468)))
         If lTest Then cTitle = StringTable2.GetString(3428)
         ' Empty by default, so the second line adds nothing when its flag is off.
         cLine2 = ""
-        lTest = Holder03.Invoke(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49472)), ResourceReader.ReadInt32(49476)))
+        lTest = ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49472)), ResourceReader.ReadInt32(49476)))
         If lTest Then
-            nYear = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(49480)))
+            nYear = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(49480)))
             ' A value below the threshold is shifted by a fixed amount before formatting. The day
             ' value in the other branch follows the same rule.
             lTest = nYear < ResourceReader.ReadInt32(49484)
@@ -37,11 +37,11 @@ Partial Public Class frmInvBillDetail
         End If
         ' CByte throws OverflowException when the stored value is outside 0 to 255, which aborts
         ' the whole load. nTemp feeds the last formatting step in both branches.
-        nTemp = CByte(Holder23.Invoke(SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49496)), ResourceReader.ReadInt32(49500)))))
-        lZatca = Holder0802.Invoke(SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49504)), ResourceReader.ReadInt32(49508))))
+        nTemp = CByte(ValueToDoubleConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49496)), ResourceReader.ReadInt32(49500)))))
+        lZatca = TextToBooleanConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49504)), ResourceReader.ReadInt32(49508))))
         lTest = lZatca
         If lTest Then
-            nDay = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(49512)))
+            nDay = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(49512)))
             lTest = nDay < ResourceReader.ReadInt32(49516)
             If lTest Then nDay = nDay + ResourceReader.ReadInt32(49520)
             ' The same cDate goes into both the query and the displayed text, so the two always
@@ -63,11 +63,11 @@ Partial Public Class frmInvBillDetail
             aParts(ResourceReader.ReadInt32(49568)) = cTitle
             aParts(ResourceReader.ReadInt32(49572)) = cLine2
             aParts(ResourceReader.ReadInt32(49576)) = [cDate]
-            aParts(ResourceReader.ReadInt32(49580)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_database, DatabaseModule.SqlText))), nTemp)
+            aParts(ResourceReader.ReadInt32(49580)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_database, DatabaseModule.SqlText))), nTemp)
             SlotHolder075.Execute(cc, SharedHolder031.Invoke(aParts))
         Else
             DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(91150), SelfHolder007.Invoke(RecordStore.Product.Id))
-            SlotHolder075.Execute(textBoxBillInfo, SharedHolder138.Invoke(cLine1, cTitle, cLine2, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_database, DatabaseModule.SqlText))), nTemp)))
+            SlotHolder075.Execute(textBoxBillInfo, SharedHolder138.Invoke(cLine1, cTitle, cLine2, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_database, DatabaseModule.SqlText))), nTemp)))
         End If
     End Sub
 
@@ -84,7 +84,7 @@ Partial Public Class frmInvBillDetail
             ' A failed save falls through to the picker, whose result is then saved in its place.
             Dim lOpen As Boolean = SaveBillDetail(Holder045.Execute(textBoxItmNumber))
             If lOpen Then
-                Holder114.Execute(textBoxItmNumber)
+                TextResetter.Invoke(textBoxItmNumber)
             Else
                 ' The flag is set before the picker opens and reset after it closes, whether or
                 ' not a code came back.
@@ -98,7 +98,7 @@ Partial Public Class frmInvBillDetail
                     Dim lTemp As Boolean = SaveBillDetail(DatabaseModule.UserName)
                 End If
                 AppFlags.Flag = ResourceReader.ReadInt32(49608) <> 0
-                Holder114.Execute(textBoxItmNumber)
+                TextResetter.Invoke(textBoxItmNumber)
                 ' UserName carries the picker's result. Clearing it keeps a stale code from being
                 ' saved after the next failed lookup.
                 DatabaseModule.UserName = ""
@@ -122,7 +122,7 @@ Partial Public Class frmInvBillDetail
                 SlotHolder075.Execute(textBoxItmNumber, FiscalYearHolder.Invoke(SelfHolder042.Invoke(Holder045.Execute(textBoxItmNumber)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(49660), ResourceReader.ReadInt32(49664), ResourceReader.ReadInt32(49668)))
                 lTest = SaveBillDetail(Holder045.Execute(textBoxItmNumber))
                 If lTest Then
-                    Holder114.Execute(textBoxItmNumber)
+                    TextResetter.Invoke(textBoxItmNumber)
                 Else
                     ' The KeyDown path does not set this, so there the picker sees whatever value
                     ' was last stored.
@@ -135,7 +135,7 @@ Partial Public Class frmInvBillDetail
                         Dim lTemp As Boolean = SaveBillDetail(DatabaseModule.UserName)
                     End If
                     AppFlags.Flag = ResourceReader.ReadInt32(49692) <> 0
-                    Holder114.Execute(textBoxItmNumber)
+                    TextResetter.Invoke(textBoxItmNumber)
                     DatabaseModule.UserName = ""
                 End If
             End If

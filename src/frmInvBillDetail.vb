@@ -26,7 +26,7 @@ Partial Class frmInvBillDetail
     ''' Both calls run on every close, whatever the close reason, and each is given this form.
     ''' </summary>
     Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Global.Support.SlotHolder062.Attach(Me)
+        Global.Support.ObjectDisposer.Invoke(Me)
         Global.Support.XericHolder.Invoke(Me)
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public Class frmInvBillMain
         If Not flag Then
             ' The grid is bound before any column is looked up by name below.
             GridBinder.Invoke(dgvinvdetmain, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(53224))))
-            Holder1012.Invoke(Me)
+            FormControlsRefresher.Invoke(Me)
 
             ' The early exit comes after binding, so the grid keeps its data even when no
             ' summaries are added.
@@ -35,33 +35,33 @@ Partial Public Class frmInvBillMain
             ' them.
             CostCenters.Invoke(QuantityRounder.Invoke(grdViewDetl))
             ' The column set here is the one the first summary item uses as its field.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53232))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53232))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53236) <> 0)
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(grdViewDetl), CType(ResourceReader.ReadInt32(53240), GroupFooterShowMode))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(grdViewDetl), CType(ResourceReader.ReadInt32(53240), GroupFooterShowMode))
 
             ' This is the only item not attached to a display column.
-            item = Holder120.Create()
-            Holder084.Invoke(item, StringTable2.GetString(87861))
+            item = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(item, StringTable2.GetString(87861))
             SummaryTypeSetter.Invoke(item, CType(ResourceReader.ReadInt32(53244), SummaryItemType))
             ScheduleHolder.Invoke(item, StringTable2.GetString(31885))
             ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item)
 
-            item1 = Holder120.Create()
-            Holder084.Invoke(item1, StringTable2.GetString(27584))
+            item1 = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(item1, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(item1, CType(ResourceReader.ReadInt32(53248), SummaryItemType))
             ScheduleHolder.Invoke(item1, StringTable2.GetString(31930))
             QuarryHolder.Invoke(item1, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(27584)))
             ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item1)
 
-            item2 = Holder120.Create()
-            Holder084.Invoke(item2, StringTable2.GetString(85260))
+            item2 = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(item2, StringTable2.GetString(85260))
             SummaryTypeSetter.Invoke(item2, CType(ResourceReader.ReadInt32(53252), SummaryItemType))
             ScheduleHolder.Invoke(item2, StringTable2.GetString(99182))
             QuarryHolder.Invoke(item2, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85260)))
             ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item2)
 
-            item3 = Holder120.Create()
-            Holder084.Invoke(item3, StringTable2.GetString(85296))
+            item3 = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(item3, StringTable2.GetString(85296))
             SummaryTypeSetter.Invoke(item3, CType(ResourceReader.ReadInt32(53256), SummaryItemType))
             ScheduleHolder.Invoke(item3, StringTable2.GetString(99217))
             QuarryHolder.Invoke(item3, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85296)))

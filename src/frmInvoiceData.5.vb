@@ -16,8 +16,8 @@ Partial Public Class frmInvoiceData
             ' In quiet mode a value read with the stored SQL text is compared with a limit; above
             ' it a message is shown and the method returns before the load flags are set or the
             ' detail view opens.
-            If ProtectedSelfHolder081.Invoke(_dataBase, DatabaseModule.SqlText) > ConstantTable.ReadInt32(56568) Then
-                SelfHolder112.Call(StringTable2.GetString(73233), StringTable2.GetString(9311), CType(ConstantTable.ReadInt32(56572), MessageBoxButtons), CType(ConstantTable.ReadInt32(56576), MessageBoxIcon))
+            If RecordCountReader.Invoke(_dataBase, DatabaseModule.SqlText) > ConstantTable.ReadInt32(56568) Then
+                MessageBoxPrompter.Invoke(StringTable2.GetString(73233), StringTable2.GetString(9311), CType(ConstantTable.ReadInt32(56572), MessageBoxButtons), CType(ConstantTable.ReadInt32(56576), MessageBoxIcon))
                 Exit Sub
             End If
         End If
@@ -33,7 +33,7 @@ Partial Public Class frmInvoiceData
         ' grid is reloaded.
         GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56588) <> 0, ConstantTable.ReadInt32(56592)))
         InitializeGridColumns()
-        Holder119.Invoke(Me)
+        FormRefresher.Invoke(Me)
     End Sub
 
     Private Sub ForwardEvent(ByVal sender As Object, ByVal e As EventArgs) Handles grid.DoubleClick
@@ -56,7 +56,7 @@ Partial Public Class frmInvoiceData
                 SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch)), StringTable2.GetString(10650), "", ConstantTable.ReadInt32(56644), ConstantTable.ReadInt32(56648), CType(ConstantTable.ReadInt32(56652), CompareMethod)))
                 GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56656) <> 0, ConstantTable.ReadInt32(56660)))
                 InitializeGridColumns()
-                Holder119.Invoke(Me)
+                FormRefresher.Invoke(Me)
             End If
         End If
     End Sub
@@ -64,7 +64,7 @@ Partial Public Class frmInvoiceData
     Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles grid.KeyDown
         If PurchaseLedger.Invoke(e) = ConstantTable.ReadInt32(56664) Then
             OnDetailButtonClick(ReportSourceResolver.Call(sender), e)
-            StockTracker2.Invoke(e, ConstantTable.ReadInt32(56668) <> 0)
+            KeyHandledSetter.Invoke(e, ConstantTable.ReadInt32(56668) <> 0)
         End If
     End Sub
 
@@ -73,7 +73,7 @@ Partial Public Class frmInvoiceData
         CostCenters.Invoke(QuantityRounder.Invoke(gvInvoices))
         GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56672) <> 0, ConstantTable.ReadInt32(56676)))
         InitializeGridColumns()
-        Holder119.Invoke(Me)
+        FormRefresher.Invoke(Me)
         ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56680) <> 0)
     End Sub
 
@@ -84,7 +84,7 @@ Partial Public Class frmInvoiceData
         If If(DatabaseModule.IsInitialized, 1, 0) = ConstantTable.ReadInt32(56684) Then
         Else
             GridBinder.Invoke(grdInvoices, BuildInvoiceTable(CByte(ConstantTable.ReadInt32(56688))))
-            Holder119.Invoke(Me)
+            FormRefresher.Invoke(Me)
             ' This exit comes after binding, so the data is shown even when no summaries are
             ' built.
             If PanelRegistry.Invoke(gvInvoices) = ConstantTable.ReadInt32(56692) Then
@@ -93,17 +93,17 @@ Partial Public Class frmInvoiceData
             GridRefresher.Invoke(gvInvoices)
             CostCenters.Invoke(QuantityRounder.Invoke(gvInvoices))
             ' The column looked up here by name is the one the count summary below is tied to.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56696))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56696))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56700) <> 0)
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gvInvoices), CType(ConstantTable.ReadInt32(56704), GroupFooterShowMode))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gvInvoices), CType(ConstantTable.ReadInt32(56704), GroupFooterShowMode))
             ' A count summary and a total summary are added to the view's group summaries, in that
             ' order.
-            countSummary = Holder120.Call()
-            Holder084.Invoke(countSummary, StringTable2.GetString(17178))
+            countSummary = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(countSummary, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(countSummary, CType(ConstantTable.ReadInt32(56708), SummaryItemType))
             Dim countIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvInvoices), countSummary)
-            totalSummary = Holder120.Call()
-            Holder084.Invoke(totalSummary, StringTable2.GetString(27584))
+            totalSummary = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(totalSummary, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(totalSummary, CType(ConstantTable.ReadInt32(56712), SummaryItemType))
             ScheduleHolder.Invoke(totalSummary, StringTable2.GetString(31930))
             QuarryHolder.Invoke(totalSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(27584)))

@@ -25,9 +25,9 @@ Partial Public Class frmInvoiceData
         sqlParts(ResourceReader.ReadInt32(56728)) = StringTable2.GetString(33667)
         ' dateFrom and dateTo go through the same two conversions, so both bounds are
         ' formatted the same way.
-        sqlParts(ResourceReader.ReadInt32(56732)) = SlotHolder016.Invoke(Me, InstanceHolder115.Invoke(dateFrom))
+        sqlParts(ResourceReader.ReadInt32(56732)) = InvoiceDataSqlDateFormatter.Invoke(Me, InstanceHolder115.Invoke(dateFrom))
         sqlParts(ResourceReader.ReadInt32(56736)) = StringTable2.GetString(29784)
-        sqlParts(ResourceReader.ReadInt32(56740)) = SlotHolder016.Invoke(Me, InstanceHolder115.Invoke(dateTo))
+        sqlParts(ResourceReader.ReadInt32(56740)) = InvoiceDataSqlDateFormatter.Invoke(Me, InstanceHolder115.Invoke(dateTo))
         sqlParts(ResourceReader.ReadInt32(56744)) = StringTable2.GetString(29799)
         ' SqlText is set before the Try, so it holds the new query even when the load below
         ' fails.
@@ -38,10 +38,10 @@ Partial Public Class frmInvoiceData
             CostCenters.Invoke(UnitHolder.Invoke(gvInvoices))
             GridBinder.Invoke(gcInvoices, PayloadHolder.Payload)
             InitializeGridColumns()
-            ' Holder081 is called on the connection only when its state matches the compared
+            ' ConnectionOpener is called on the connection only when its state matches the compared
             ' value, and always before the query uses that connection.
             If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(56748) Then
-                Holder081.Invoke(DatabaseModule.Connection)
+                ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
             ' queryResult feeds both the status choice and the text formatted into lblStatus.
             queryResult = IngredientHolder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), gcInvoices)
@@ -61,27 +61,27 @@ Partial Public Class frmInvoiceData
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56784)), StringTable2.GetString(27379))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56788)), StringTable2.GetString(27431))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56792)), StringTable2.GetString(12823))
-            ClaimHolder2.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56796))), ResourceReader.ReadInt32(56800))
-            ValueConverter.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56804))), StringTable2.GetString(22572))
+            FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56796))), ResourceReader.ReadInt32(56800))
+            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56804))), StringTable2.GetString(22572))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56808)), StringTable2.GetString(36003))
-            ClaimHolder2.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56812))), ResourceReader.ReadInt32(56816))
-            ValueConverter.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56820))), StringTable2.GetString(22572))
+            FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56812))), ResourceReader.ReadInt32(56816))
+            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56820))), StringTable2.GetString(22572))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56824)), StringTable2.GetString(85227))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56828)), StringTable2.GetString(13209))
-            ClaimHolder2.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56832))), ResourceReader.ReadInt32(56836))
-            ValueConverter.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56840))), StringTable2.GetString(40076))
-            ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder095.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56844)))), ResourceReader.ReadInt32(56848))
-            ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder57.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56852)))), ResourceReader.ReadInt32(56856))
-            ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder095.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56860)))), ResourceReader.ReadInt32(56864))
-            ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder57.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56868)))), ResourceReader.ReadInt32(56872))
-            ' Holder119 runs on the form after the column settings and before mainView is read
+            FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56832))), ResourceReader.ReadInt32(56836))
+            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56840))), StringTable2.GetString(40076))
+            HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56844)))), ResourceReader.ReadInt32(56848))
+            HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56852)))), ResourceReader.ReadInt32(56856))
+            HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56860)))), ResourceReader.ReadInt32(56864))
+            HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56868)))), ResourceReader.ReadInt32(56872))
+            ' FormRefresher runs on the form after the column settings and before mainView is read
             ' from gcInvoices.
-            Holder119.Invoke(Me)
-            mainView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(gcInvoices))
-            SlotHolder068.Execute(SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56876)))
+            FormRefresher.Invoke(Me)
+            mainView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(gcInvoices))
+            DefaultAppearanceFontSetter.Create(SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56876)))
 
             DeliveryRoutes.Invoke(DepartmentHolder.Invoke(mainView), CBool(ResourceReader.ReadInt32(56880)))
-            Holder006.Invoke(ProtectedSelfHolder123.Invoke(mainView), CBool(ResourceReader.ReadInt32(56884)))
+            GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(mainView), CBool(ResourceReader.ReadInt32(56884)))
             SupplierHolder.Invoke(AppointmentHolder.Invoke(mainView), CBool(ResourceReader.ReadInt32(56888)))
             TableOrders.Invoke(AppointmentHolder.Invoke(mainView), CBool(ResourceReader.ReadInt32(56892)))
 
@@ -90,21 +90,21 @@ Partial Public Class frmInvoiceData
             view = gvInvoices
             AutoWidthSetter.Invoke(view, ResourceReader.ReadInt32(56896))
             ImportReader.Invoke(view, ResourceReader.ReadInt32(56900))
-            Holder032.Invoke(Holder079.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56904), ResourceReader.ReadInt32(56908)))
-            Holder032.Invoke(Holder121.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56912), ResourceReader.ReadInt32(56916)))
-            Holder032.Invoke(ChequeHolder2.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56920)))
-            Holder032.Invoke(Holder1002.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56924)))
+            Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56904), ResourceReader.ReadInt32(56908)))
+            Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56912), ResourceReader.ReadInt32(56916)))
+            Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56920)))
+            Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56924)))
             Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56928)))
             WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56932)))
-            TaxHolder.Invoke(ProtectedSelfHolder125.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(56936))
+            TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(56936))
             PagerHolder.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(56940))
-            InstanceHolder138.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(56944))
+            HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(56944))
             TernHolder.Invoke(DepartmentHolder.Invoke(view), CBool(ResourceReader.ReadInt32(56948)))
-            ProtectedSelfHolder084.Invoke(view, ResourceReader.ReadInt32(56952))
-            ProtectedSelfHolder011.Invoke(BarcodeScanner.Invoke(Holder096.Invoke(InstanceHolder092.Invoke(view))), CBool(ResourceReader.ReadInt32(56956)))
-            Holder094.Invoke(QuailHolder.Invoke(view), CBool(ResourceReader.ReadInt32(56960)))
+            FocusRectStyleSetter.Invoke(view, ResourceReader.ReadInt32(56952))
+            UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), CBool(ResourceReader.ReadInt32(56956)))
+            FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(view), CBool(ResourceReader.ReadInt32(56960)))
             YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56964)))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(56968))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(56968))
 
         Catch ex As System.Exception
             ' Any failure inside the Try ends here, and the grid settings after the failing

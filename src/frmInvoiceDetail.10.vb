@@ -27,31 +27,31 @@ Partial Public Class frmInvoiceDetail
         Else
             DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(123701), Replace(strItemCode, "'", "''"), StringTable2.GetString(10035))
         End If
-        If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(67780) Then Holder081.Invoke(DatabaseModule.Connection)
+        If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(67780) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         cmdSelect = PlanHolder.Execute()
-        Holder49.Invoke(cmdSelect, DatabaseModule.Connection)
+        CommandConnectionSetter.Invoke(cmdSelect, DatabaseModule.Connection)
         StatusBarHolder.Invoke(cmdSelect, DatabaseModule.SqlText)
-        DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmdSelect)
+        DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmdSelect)
         Try
         ' Taken before any row is added. The new line is then addressed at this index, so it must
         ' stay the count from before the add.
         lngRowCount = KestrelHolder.GetLimit(_dataGridView)
-        InstanceHolder109.Invoke(DatabaseModule.Reader)
+        DataReaderAdvancer.Invoke(DatabaseModule.Reader)
         If RavenHolder.Invoke(DatabaseModule.Reader) Then
             blnNotFound = ResourceReader.ReadInt32(67784) <> 0
             ' Scans the existing lines for the same item. Exit For stops at the first match, so if
             ' the code appears twice only one line is changed.
             For intRow = ResourceReader.ReadInt32(67788) To KestrelHolder.GetLimit(_dataGridView) - ResourceReader.ReadInt32(67792) Step ResourceReader.ReadInt32(67856)
                 If OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67796))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67800) <> 0) Then
-                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67804)), SlotHolder026.Execute(SharedHolder124.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67808)))) + ResourceReader.ReadDouble(67812), StringTable2.GetString(10638)))
-                    dblAmount = SharedHolder124.Execute(StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67820))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67824)))))
+                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67804)), SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67808)))) + ResourceReader.ReadDouble(67812), StringTable2.GetString(10638)))
+                    dblAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67820))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67824)))))
                     ' The discount is either kept from a cell as it stands or worked out from the
                     ' new amount and a rate cell, then taken off the amount.
-                    If BatchHolder2.Invoke(chkDiscountAmount) Then
-                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67828)), BudgetHolder2.Execute(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67832)))))
+                    If CheckedStateReader.Invoke(chkDiscountAmount) Then
+                        CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67828)), ValueSubtractor.Invoke(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67832)))))
                     Else
-                        dblDiscount = SharedHolder124.Execute(SelfHolder077.Execute(StockTransfers.Execute(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67836)))), ResourceReader.ReadInt32(67840)))
-                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67844)), dblAmount - dblDiscount)
+                        dblDiscount = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(StockTransfers.Execute(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67836)))), ResourceReader.ReadInt32(67840)))
+                        CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67844)), dblAmount - dblDiscount)
                     End If
                     ' Totals are refreshed right after the matched line changes, before the loop
                     ' exits.
@@ -68,10 +68,10 @@ Partial Public Class frmInvoiceDetail
                 ' leaves them undone.
                 If AppFlags.IsQuietMode Then
                     If If(KestrelHolder.GetLimit(_dataGridView) < ResourceReader.ReadInt32(67864), 1, 0) = ResourceReader.ReadInt32(67868) Then
-                        SelfHolder112.Execute(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(67872), ResourceReader.ReadInt32(67876))
+                        MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(67872), ResourceReader.ReadInt32(67876))
                         ReaderCloser.Invoke(DatabaseModule.Reader)
-                        SlotHolder062.Invoke(cmdSelect)
-                        Holder114.Invoke(txtBarcode)
+                        ObjectDisposer.Invoke(cmdSelect)
+                        TextResetter.Invoke(txtBarcode)
                         Holder043.Invoke(txtBarcode)
                         blnResult = ResourceReader.ReadInt32(67880) <> 0
                         Return blnResult
@@ -80,35 +80,35 @@ Partial Public Class frmInvoiceDetail
                 Dim rowsItems As DataGridViewRowCollection = Holder41.Invoke(_dataGridView)
                 arrCells = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(67884))
                 arrCells(ResourceReader.ReadInt32(67888)) = lngRowCount
-                ProtectedSelfHolder130.Invoke(rowsItems, arrCells)
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67892)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67896)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8985))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67900)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9004))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67904)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(124523))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67908)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9027)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67912)), StringTable2.GetString(18971))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67916)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18453))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67920)), StringTable2.GetString(10638))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67924)), StringTable2.GetString(12928))
+                GridRowAdder.Invoke(rowsItems, arrCells)
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67892)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67896)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8985))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67900)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9004))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67904)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(124523))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67908)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9027)))), StringTable2.GetString(10638)))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67912)), StringTable2.GetString(18971))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67916)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18453))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67920)), StringTable2.GetString(10638))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67924)), StringTable2.GetString(12928))
                 ' Built from two cells of the new row, so the cells written above must be filled
                 ' before this line runs.
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67928)), StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67932))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67936)))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67940)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18495))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67944)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18510))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67948)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18529))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67928)), StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67932))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67936)))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67940)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18495))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67944)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18510))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), CInt(lngRowCount))), ResourceReader.ReadInt32(67948)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18529))))
                 RecalculateTotals()
                 blnResult = ResourceReader.ReadInt32(67952) <> 0
             End If
         End If
         Catch
             ReaderCloser.Invoke(DatabaseModule.Reader)
-            SlotHolder062.Invoke(cmdSelect)
+            ObjectDisposer.Invoke(cmdSelect)
             Throw
         End Try
         ' Common exit for the matched, new-line and no-record paths. The reader is handled before
         ' the command it came from.
         ReaderCloser.Invoke(DatabaseModule.Reader)
-        SlotHolder062.Invoke(cmdSelect)
+        ObjectDisposer.Invoke(cmdSelect)
         ' Clearing and refocusing the box leaves it ready for the next scan.
         SlotHolder075.Invoke(txtBarcode, "")
         Holder043.Invoke(txtBarcode)

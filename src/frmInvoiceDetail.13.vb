@@ -6,7 +6,7 @@ Partial Public Class frmInvoiceDetail
 #Region "Form Events"
 
     Private Sub InvoiceDetailFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        SlotHolder062.Execute(Me)
+        ObjectDisposer.Invoke(Me)
         XericHolder.Invoke(Me)
     End Sub
     Private Sub InvoiceDetailKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
@@ -56,7 +56,7 @@ Partial Public Class frmInvoiceDetail
             If InstanceHolder023.Execute(e) = ResourceReader.ReadInt32(68432) Then
                 LoginValidator.Execute(e, ResourceReader.ReadInt32(68436) <> 0)
                 If SaveInvoiceDetail(Holder045.Execute(txtProductCode)) Then
-                    Holder114.Execute(txtProductCode)
+                    TextResetter.Invoke(txtProductCode)
                 Else
                     ' This is the same picker fallback as in the KeyDown handler, and it uses its
                     ' own flag values.

@@ -12,9 +12,9 @@ Partial Public Class frmInvoiceDetail
             Case 9
                 ' Cases 9 and 10 read the clicked row's value through the same lookup and differ
                 ' only in which handler receives it.
-                ApplyEnteredCode(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(_dataGridView), LineItemHolder.Invoke(e))))
+                ApplyEnteredCode(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(EquipmentHolder.Invoke(_dataGridView), LineItemHolder.Invoke(e))))
             Case 10
-                ApplyItemChange(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(_dataGridView), LineItemHolder.Invoke(e))))
+                ApplyItemChange(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(EquipmentHolder.Invoke(_dataGridView), LineItemHolder.Invoke(e))))
                 Holder043.Invoke(txtItemCode)
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(35925)
@@ -31,23 +31,23 @@ Partial Public Class frmInvoiceDetail
         If SlotHolder106.Invoke(value, StringTable2.GetString(109562), ResourceReader.ReadInt32(68672) <> 0) = ResourceReader.ReadInt32(68676) Then
             If AppFlags.IsQuietMode Then
                 If If(KestrelHolder.GetLimit(_dataGridView) < ResourceReader.ReadInt32(68680), 1, 0) = ResourceReader.ReadInt32(68684) Then
-                    SelfHolder112.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(68688), ResourceReader.ReadInt32(68692))
+                    MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(68688), ResourceReader.ReadInt32(68692))
                     Exit Sub
                 End If
             End If
-            ProtectedSelfHolder058.Invoke(Holder41.Invoke(_dataGridView))
+            EmptyGridRowAdder.Invoke(Holder41.Invoke(_dataGridView))
             ' The target row is recomputed from the grid on every line, after the call above has
             ' run, so moving that call below these writes could change which row gets the
             ' defaults.
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68696))), ResourceReader.ReadInt32(68700)), ResourceReader.ReadInt32(68704) <> 0)
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68708))), ResourceReader.ReadInt32(68712)), StringTable2.GetString(124548))
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68716))), ResourceReader.ReadInt32(68720)), ResourceReader.ReadDouble(68724))
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68732))), ResourceReader.ReadInt32(68736)), ResourceReader.ReadDouble(68740))
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68748))), ResourceReader.ReadInt32(68752)), ResourceReader.ReadDouble(68756))
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68764))), ResourceReader.ReadInt32(68768)), ResourceReader.ReadDouble(68772))
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68780))), ResourceReader.ReadInt32(68784)), ResourceReader.ReadDouble(68788))
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68796))), ResourceReader.ReadInt32(68800)), ResourceReader.ReadDouble(68804))
-            ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68812))), ResourceReader.ReadInt32(68816)), "")
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68696))), ResourceReader.ReadInt32(68700)), ResourceReader.ReadInt32(68704) <> 0)
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68708))), ResourceReader.ReadInt32(68712)), StringTable2.GetString(124548))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68716))), ResourceReader.ReadInt32(68720)), ResourceReader.ReadDouble(68724))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68732))), ResourceReader.ReadInt32(68736)), ResourceReader.ReadDouble(68740))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68748))), ResourceReader.ReadInt32(68752)), ResourceReader.ReadDouble(68756))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68764))), ResourceReader.ReadInt32(68768)), ResourceReader.ReadDouble(68772))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68780))), ResourceReader.ReadInt32(68784)), ResourceReader.ReadDouble(68788))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68796))), ResourceReader.ReadInt32(68800)), ResourceReader.ReadDouble(68804))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), RoundingHolder.Invoke(Holder41.Invoke(_dataGridView)) - ResourceReader.ReadInt32(68812))), ResourceReader.ReadInt32(68816)), "")
             ' Totals are recalculated once, only after every default has been written.
             RecalculateTotals()
         End If
@@ -55,7 +55,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub ApplyItemChange(ByVal value As String)
         If SlotHolder106.Invoke(value, StringTable2.GetString(9452), ResourceReader.ReadInt32(68820) <> 0) = ResourceReader.ReadInt32(68824) Then
-            LedgerEntryHolder.Invoke(Holder41.Invoke(_dataGridView), InstanceHolder067.Invoke(_dataGridView))
+            LedgerEntryHolder.Invoke(Holder41.Invoke(_dataGridView), CurrentRowReader.Invoke(_dataGridView))
             RecalculateTotals()
         End If
         ' This runs whether or not the check passed.
@@ -81,7 +81,7 @@ Partial Public Class frmInvoiceDetail
         ' never loaded.
         DatabaseModule.UserName = ""
         AppFlags.IsCustomerLookup = ResourceReader.ReadInt32(68836) <> 0
-        Dim customerForm As frmCustomer = SharedHolder132.Invoke()
+        Dim customerForm As frmCustomer = CustomerWindowFactory.Invoke()
         MeterHolder.Invoke(customerForm)
         ' VB Or does not short-circuit, so the second test always runs even when the first is
         ' already true.

@@ -2,14 +2,14 @@ Partial Public Class frmInvoiceDetail
     Inherits System.Windows.Forms.Form
 
     Private Sub LoadInvoiceDetail(Optional ByVal invoiceNo As String = "")
-        Support.Holder114.Invoke(_invoiceIdTextBox)
+        Support.TextResetter.Invoke(_invoiceIdTextBox)
         Support.ValueAssigner.Invoke(_invoiceIdTextBox, "")
 
-        Support.Holder114.Invoke(_customerNameTextBox)
-        Support.Holder114.Invoke(txtDate)
-        Support.Holder114.Invoke(_addressTextBox)
-        Support.Holder114.Invoke(_telephoneTextBox)
-        Support.Holder114.Invoke(txtMobile)
+        Support.TextResetter.Invoke(_customerNameTextBox)
+        Support.TextResetter.Invoke(txtDate)
+        Support.TextResetter.Invoke(_addressTextBox)
+        Support.TextResetter.Invoke(_telephoneTextBox)
+        Support.TextResetter.Invoke(txtMobile)
 
         Support.DatabaseModule.SqlText = Support.InstanceHolder095.Execute(Support.StringTable2.GetString(124561), invoiceNo, Support.StringTable2.GetString(90057))
 
@@ -20,18 +20,18 @@ Partial Public Class frmInvoiceDetail
             Support.DatabaseModule.Command = Support.PlanHolder.Execute()
             Dim parts As String()
             If Support.YewHolder.Invoke(Support.DatabaseModule.Connection) = Support.ResourceReader.ReadInt32(68856) Then
-                Support.Holder081.Invoke(Support.DatabaseModule.Connection)
+                Support.ConnectionOpener.Invoke(Support.DatabaseModule.Connection)
             End If
-            Support.Holder49.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.Connection)
+            Support.CommandConnectionSetter.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.Connection)
             Support.StatusBarHolder.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.SqlText)
-            reader = Support.ProtectedSelfHolder095.Invoke(Support.DatabaseModule.Command)
-            Do While Support.InstanceHolder109.Invoke(reader)
+            reader = Support.CommandReaderExecutor.Invoke(Support.DatabaseModule.Command)
+            Do While Support.DataReaderAdvancer.Invoke(reader)
                 Support.SlotHolder075.Invoke(_invoiceIdTextBox, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14163))))
-                Support.ValueAssigner.Invoke(_invoiceIdTextBox, Support.Holder23.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))))
+                Support.ValueAssigner.Invoke(_invoiceIdTextBox, Support.ValueToDoubleConverter.Invoke(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))))
                 Support.SlotHolder075.Invoke(txtDate, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32563))))
 
                 If If(Support.SlotHolder106.Execute(Support.SelfHolder042.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635)))), "", Support.ResourceReader.ReadInt32(68860) <> 0) = Support.ResourceReader.ReadInt32(68864), 1, 0) = Support.ResourceReader.ReadInt32(68868) Then
-                    If Support.SlotHolder106.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635))), Support.StringTable2.GetString(87779), Support.ResourceReader.ReadInt32(68872) <> 0) = Support.ResourceReader.ReadInt32(68876) Or Support.SlotHolder106.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635))), Support.StringTable2.GetString(87804), Support.ResourceReader.ReadInt32(68880) <> 0) = Support.ResourceReader.ReadInt32(68884) Or Support.Holder0802.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53558)))) Then
+                    If Support.SlotHolder106.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635))), Support.StringTable2.GetString(87779), Support.ResourceReader.ReadInt32(68872) <> 0) = Support.ResourceReader.ReadInt32(68876) Or Support.SlotHolder106.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635))), Support.StringTable2.GetString(87804), Support.ResourceReader.ReadInt32(68880) <> 0) = Support.ResourceReader.ReadInt32(68884) Or Support.TextToBooleanConverter.Invoke(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53558)))) Then
                         parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(68888))
                         parts(Support.ResourceReader.ReadInt32(68892)) = ""
                         parts(Support.ResourceReader.ReadInt32(68896)) = Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(27406)))
@@ -58,7 +58,7 @@ Partial Public Class frmInvoiceDetail
                 line4 = Support.SelfHolder042.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53573))))
 
                 If If(Support.RowanHolder.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))) = Support.ResourceReader.ReadDouble(68936), 1, 0) = Support.ResourceReader.ReadInt32(68944) Then
-                    If If(Support.Holder0802.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53558)))), 1, 0) = Support.ResourceReader.ReadInt32(68948) Then
+                    If If(Support.TextToBooleanConverter.Invoke(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53558)))), 1, 0) = Support.ResourceReader.ReadInt32(68948) Then
                         If If(Support.RowanHolder.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(87840)))) = Support.ResourceReader.ReadDouble(68952), 1, 0) = Support.ResourceReader.ReadInt32(68960) Then
                             If If(Support.SlotHolder106.Execute(line2, "", Support.ResourceReader.ReadInt32(68964) <> 0) = Support.ResourceReader.ReadInt32(68968), 1, 0) = Support.ResourceReader.ReadInt32(68972) And If(Support.SlotHolder106.Execute(line3, "", Support.ResourceReader.ReadInt32(68976) <> 0) = Support.ResourceReader.ReadInt32(68980), 1, 0) = Support.ResourceReader.ReadInt32(68984) Then
                                 parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(68988))
@@ -89,7 +89,7 @@ Partial Public Class frmInvoiceDetail
                             Else
                                 Support.SlotHolder075.Invoke(_addressTextBox, line1)
                             End If
-                            Support.SlotHolder052.Invoke(pnlAddress, Support.ResourceReader.ReadInt32(69108) <> 0)
+                            Support.ControlVisibilitySetter.Invoke(pnlAddress, Support.ResourceReader.ReadInt32(69108) <> 0)
                         Else
                             If If(Support.SlotHolder106.Execute(line2, "", Support.ResourceReader.ReadInt32(69112) <> 0) = Support.ResourceReader.ReadInt32(69116), 1, 0) = Support.ResourceReader.ReadInt32(69120) And If(Support.SlotHolder106.Execute(line3, "", Support.ResourceReader.ReadInt32(69124) <> 0) = Support.ResourceReader.ReadInt32(69128), 1, 0) = Support.ResourceReader.ReadInt32(69132) Then
                                 parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(69136))
@@ -120,10 +120,10 @@ Partial Public Class frmInvoiceDetail
                             Else
                                 Support.SlotHolder075.Invoke(_addressTextBox, line1)
                             End If
-                            Support.SlotHolder052.Invoke(pnlAddress, Support.ResourceReader.ReadInt32(69256) <> 0)
+                            Support.ControlVisibilitySetter.Invoke(pnlAddress, Support.ResourceReader.ReadInt32(69256) <> 0)
                         End If
-                        Support.SlotHolder052.Invoke(btnEdit, Support.ResourceReader.ReadInt32(69260) <> 0)
-                        Support.SlotHolder052.Invoke(btnDelete, Support.ResourceReader.ReadInt32(69264) <> 0)
+                        Support.ControlVisibilitySetter.Invoke(btnEdit, Support.ResourceReader.ReadInt32(69260) <> 0)
+                        Support.ControlVisibilitySetter.Invoke(btnDelete, Support.ResourceReader.ReadInt32(69264) <> 0)
                     Else
                         parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(69268))
                         parts(Support.ResourceReader.ReadInt32(69272)) = line1
@@ -134,8 +134,8 @@ Partial Public Class frmInvoiceDetail
                         parts(Support.ResourceReader.ReadInt32(69292)) = Support.StringTable2.GetString(69588)
                         parts(Support.ResourceReader.ReadInt32(69296)) = line4
                         Support.SlotHolder075.Invoke(_addressTextBox, Support.SharedHolder031.Execute(parts))
-                        Support.SlotHolder052.Invoke(btnEdit, Support.ResourceReader.ReadInt32(69300) <> 0)
-                        Support.SlotHolder052.Invoke(btnDelete, Support.ResourceReader.ReadInt32(69304) <> 0)
+                        Support.ControlVisibilitySetter.Invoke(btnEdit, Support.ResourceReader.ReadInt32(69300) <> 0)
+                        Support.ControlVisibilitySetter.Invoke(btnDelete, Support.ResourceReader.ReadInt32(69304) <> 0)
                     End If
                 End If
 
@@ -149,7 +149,7 @@ Partial Public Class frmInvoiceDetail
                 Support.SlotHolder075.Invoke(txtPhoneNo, Support.SelfHolder042.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53590)))))
             Loop
             Support.ReaderCloser.Invoke(reader)
-            Support.SlotHolder062.Invoke(Support.DatabaseModule.Command)
+            Support.ObjectDisposer.Invoke(Support.DatabaseModule.Command)
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 reader.Close()

@@ -23,9 +23,9 @@ Partial Public Class frmInvoiceDetail
         Dim Rate, Reason As String
 
         ' Every field below is read from this single result, so all values come from the same row.
-        Dim dsItem As DataTable = WarehouseHolder2.Execute(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(20095), StringTable2.GetString(20122), StringTable2.GetString(20147), StringTable2.GetString(20170), StringTable2.GetString(20197))
+        Dim dsItem As DataTable = NumberingFormatReader.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(20095), StringTable2.GetString(20122), StringTable2.GetString(20147), StringTable2.GetString(20170), StringTable2.GetString(20197))
 
-        Rate = SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69492)), ResourceReader.ReadInt32(69496)))
+        Rate = SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69492)), ResourceReader.ReadInt32(69496)))
 
         ' Stays empty unless the flag below is set, and is then passed to the output as an empty
         ' string.
@@ -36,17 +36,17 @@ Partial Public Class frmInvoiceDetail
         Dim DeliveryText, DefaultText As String
         Dim dr() As String
 
-        Dim Condition As Boolean = Holder03.Invoke(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69500)), ResourceReader.ReadInt32(69504)))
+        Dim Condition As Boolean = ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69500)), ResourceReader.ReadInt32(69504)))
         If Condition Then Abatement = StringTable2.GetString(3428)
 
         ' Starts empty; both branch tests compare Reason with an empty string, so this default
         ' decides the path when the flag below is not set.
         Reason = ""
 
-        Condition = Holder03.Invoke(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69508)), ResourceReader.ReadInt32(69512)))
+        Condition = ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69508)), ResourceReader.ReadInt32(69512)))
         If Condition Then
             ' A value below the threshold gets an offset added before it is formatted.
-            Abate = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69516)))
+            Abate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69516)))
             Condition = Abate < ResourceReader.ReadInt32(69520)
             If Condition Then Abate = Abate + ResourceReader.ReadInt32(69524)
             Reason = Formatter.Invoke(SelfHolder007.Invoke(Abate), ResourceReader.ReadInt32(69528))
@@ -54,8 +54,8 @@ Partial Public Class frmInvoiceDetail
 
         ' CByte raises an exception for a value outside 0 to 255, so an out-of-range tax rate
         ' stops the whole load before any text is written.
-        VATTaxRate = CByte(Holder23.Invoke(SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69532)), ResourceReader.ReadInt32(69536)))))
-        IsDeliveryNote = Holder0802.Invoke(SelfHolder134.Execute(SlotHolder122.Execute(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69540)), ResourceReader.ReadInt32(69544))))
+        VATTaxRate = CByte(ValueToDoubleConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69532)), ResourceReader.ReadInt32(69536)))))
+        IsDeliveryNote = TextToBooleanConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69540)), ResourceReader.ReadInt32(69544))))
 
         ' And evaluates both sides, so the Reason test runs even for ordinary invoices; only a
         ' delivery note that also passes that test takes this branch.
@@ -63,7 +63,7 @@ Partial Public Class frmInvoiceDetail
 
         If Condition Then
 
-            vatRate = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69560)))
+            vatRate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69560)))
             Condition = vatRate < ResourceReader.ReadInt32(69564)
             If Condition Then vatRate = vatRate + ResourceReader.ReadInt32(69568)
 
@@ -88,14 +88,14 @@ Partial Public Class frmInvoiceDetail
             dr(ResourceReader.ReadInt32(69616)) = Abatement
             dr(ResourceReader.ReadInt32(69620)) = Reason
             dr(ResourceReader.ReadInt32(69624)) = DisplayText
-            dr(ResourceReader.ReadInt32(69628)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_dataBase, DatabaseModule.SqlText))), VATTaxRate)
+            dr(ResourceReader.ReadInt32(69628)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), VATTaxRate)
             SlotHolder075.Execute(txtTarget, SharedHolder031.Invoke(dr))
         Else
             Condition = (If(SlotHolder106.Invoke(Reason, "", ResourceReader.ReadInt32(69632) <> 0) = ResourceReader.ReadInt32(69636), 1, 0) = ResourceReader.ReadInt32(69640)) And (If(IsDeliveryNote, 1, 0) = ResourceReader.ReadInt32(69644))
 
             If Condition Then
                 DatabaseModule.SqlText = InstanceHolder095.Invoke(StringTable2.GetString(125915), Reason, StringTable2.GetString(19731))
-                SlotHolder075.Execute(Me.txtAmount, SharedHolder138.Invoke(Rate, Abatement, Reason, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_dataBase, DatabaseModule.SqlText))), VATTaxRate)))
+                SlotHolder075.Execute(Me.txtAmount, SharedHolder138.Invoke(Rate, Abatement, Reason, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), VATTaxRate)))
             Else
                 DeliveryText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ResourceReader.ReadInt32(69648))
                 DeliveryText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), DeliveryText), ResourceReader.ReadInt32(69652))
@@ -103,7 +103,7 @@ Partial Public Class frmInvoiceDetail
 
                 ' Reason is rebuilt here from the date, the same way as above, overwriting any
                 ' value set there, so the query below never uses the earlier Reason.
-                Abate = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69656)))
+                Abate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69656)))
                 Condition = Abate < ResourceReader.ReadInt32(69660)
                 If Condition Then Abate = Abate + ResourceReader.ReadInt32(69664)
                 Reason = Formatter.Invoke(SelfHolder007.Invoke(Abate), ResourceReader.ReadInt32(69668))
@@ -119,7 +119,7 @@ Partial Public Class frmInvoiceDetail
                     dr(ResourceReader.ReadInt32(69688)) = Reason
                     dr(ResourceReader.ReadInt32(69692)) = StringTable2.GetString(19731)
                     DatabaseModule.SqlText = SharedHolder031.Invoke(dr)
-                    SlotHolder075.Execute(Me.txtAmount, SharedHolder138.Invoke(Rate, Abatement, DeliveryText, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_dataBase, DatabaseModule.SqlText))), VATTaxRate)))
+                    SlotHolder075.Execute(Me.txtAmount, SharedHolder138.Invoke(Rate, Abatement, DeliveryText, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), VATTaxRate)))
                 Else
                     dr = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(69696))
                     dr(ResourceReader.ReadInt32(69700)) = StringTable2.GetString(126163)
@@ -128,7 +128,7 @@ Partial Public Class frmInvoiceDetail
                     dr(ResourceReader.ReadInt32(69712)) = Reason
                     dr(ResourceReader.ReadInt32(69716)) = StringTable2.GetString(19731)
                     DatabaseModule.SqlText = SharedHolder031.Invoke(dr)
-                    SlotHolder075.Execute(Me.txtAmount, InstanceHolder095.Invoke(Rate, Abatement, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(SlotHolder084.Execute(_dataBase, DatabaseModule.SqlText))), VATTaxRate)))
+                    SlotHolder075.Execute(Me.txtAmount, InstanceHolder095.Invoke(Rate, Abatement, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), VATTaxRate)))
                 End If
             End If
 

@@ -6,7 +6,7 @@ Partial Class frmInvoiceDetail
     ''' handler.
     ''' </summary>
     Private Sub ValidateEnterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _discountPercentTextBox.KeyPress
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71360) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71360) Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71364) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
@@ -18,7 +18,7 @@ Partial Class frmInvoiceDetail
         ' The key value is compared as an Integer. Only the matched key has its flag set and the
         ' follow-up call made. Other keys leave e untouched.
         If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(71372) Then
-            Support.StockTracker2.Invoke(e, Support.ConstantTable.ReadInt32(71376) <> 0)
+            Support.KeyHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71376) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         End If
     End Sub
@@ -36,12 +36,12 @@ Partial Class frmInvoiceDetail
         Else
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71392) <> 0)
         End If
-        c = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71396)
+        c = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71396)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71400) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -49,13 +49,13 @@ Partial Class frmInvoiceDetail
         ' Same shape as SuppressKeyDown, with its own table entries. Changing one does not change
         ' the other.
         If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(71404) Then
-            Support.StockTracker2.Invoke(e, Support.ConstantTable.ReadInt32(71408) <> 0)
+            Support.KeyHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71408) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub HandleEnterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _telephoneTextBox.KeyPress
-        If Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71412) Then
+        If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71412) Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71416) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
@@ -71,7 +71,7 @@ Partial Class frmInvoiceDetail
     ''' auto-calculate state or from a check of the key against the field's current text.
     ''' </summary>
     Private Sub FilterAmountKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAmount.KeyPress
-        Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71424)
+        Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71424)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71428) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
@@ -84,13 +84,13 @@ Partial Class frmInvoiceDetail
             Else
                 ' The current amount text is passed with the key, so whether a key is accepted
                 ' depends on what has already been typed.
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtAmount)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtAmount)))
             End If
         End If
     End Sub
 
     Private Sub FilterQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtReturns.KeyPress
-        Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71440)
+        Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71440)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71444) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
@@ -99,13 +99,13 @@ Partial Class frmInvoiceDetail
             If c Then
                 Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71452) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_quantityTextBox)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_quantityTextBox)))
             End If
         End If
     End Sub
 
     Private Sub FilterPriceKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrice.KeyPress
-        Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71456)
+        Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71456)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71460) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
@@ -114,13 +114,13 @@ Partial Class frmInvoiceDetail
             If c Then
                 Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71468) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtPrice)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtPrice)))
             End If
         End If
     End Sub
 
     Private Sub FilterDiscountKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _discountTextBox.KeyPress
-        Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71472)
+        Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71472)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71476) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
@@ -129,13 +129,13 @@ Partial Class frmInvoiceDetail
             If c Then
                 Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71484) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_discountTextBox)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_discountTextBox)))
             End If
         End If
     End Sub
 
     Private Sub FilterTaxKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _vatTextBox.KeyPress
-        Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71488)
+        Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71488)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71492) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
@@ -144,7 +144,7 @@ Partial Class frmInvoiceDetail
             If c Then
                 Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71500) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_vatTextBox)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_vatTextBox)))
             End If
         End If
     End Sub
@@ -162,7 +162,7 @@ Partial Class frmInvoiceDetail
     End Sub
 
     Private Sub HandleItemCodeKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemCode.KeyPress
-        Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71520)
+        Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71520)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71524) <> 0)
             ' Same two-test check as ValidateItemCode, with both operands always evaluated. Keep
@@ -171,7 +171,7 @@ Partial Class frmInvoiceDetail
             If c Then Support.SlotHolder075.Invoke(txtItemCode, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71540)))
             ' Runs after the default is applied, so a defaulted item code is also rewritten
             ' through these two calls before anything below reads it.
-            Support.SlotHolder075.Invoke(txtItemCode, Support.InstanceHolder048.Run(Support.SlotHolder037.Run(Support.Holder045.Invoke(txtItemCode))))
+            Support.SlotHolder075.Invoke(txtItemCode, Support.FlagTextConverter.Invoke(Support.ByteParser.Invoke(Support.Holder045.Invoke(txtItemCode))))
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71544)
             ' Totals are recalculated only after the item code text has been defaulted and
             ' rewritten, and only when the auto-calculate state matches the table value.
@@ -183,9 +183,9 @@ Partial Class frmInvoiceDetail
             ' current item code text.
             c = If(Support.ReceiptHolder.Invoke(cboUnit) > Support.ConstantTable.ReadInt32(71548), 1, 0) = Support.ConstantTable.ReadInt32(71552)
             If c Then
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtItemCode)))
+                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtItemCode)))
             End If
         End If
     End Sub
@@ -195,21 +195,21 @@ Partial Class frmInvoiceDetail
     End Sub
 
     Private Sub HandleQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _quantityTextBox.KeyPress
-        Dim c As Boolean = Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71556)
+        Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71556)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71560) <> 0)
             c = Support.SlotHolder106.Run(Support.Holder045.Invoke(_quantityTextBox), "", Support.ConstantTable.ReadInt32(71564) <> 0) = Support.ConstantTable.ReadInt32(71568) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(_quantityTextBox)) = Support.ConstantTable.ReadInt32(71572)
             If c Then Support.SlotHolder075.Invoke(_quantityTextBox, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71576)))
             ' As with the item code, the rewrite follows the default, so an empty quantity that
             ' was defaulted is rewritten too before RecalculateTotals runs.
-            Support.SlotHolder075.Invoke(_quantityTextBox, Support.InstanceHolder048.Run(Support.SlotHolder037.Run(Support.Holder045.Invoke(_quantityTextBox))))
+            Support.SlotHolder075.Invoke(_quantityTextBox, Support.FlagTextConverter.Invoke(Support.ByteParser.Invoke(Support.Holder045.Invoke(_quantityTextBox))))
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71580)
             If c Then RecalculateTotals()
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             ' Other keys are checked by the character alone, without the current quantity text,
             ' unlike the amount-style filters above.
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.InstanceHolder036.Run(Support.InstanceHolder023.Invoke(e))))
+            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 

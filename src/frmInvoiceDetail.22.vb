@@ -8,7 +8,7 @@ Partial Public Class frmInvoiceDetail
     ''' viewer's toolbar. The placeholder is sized first, then the combo box gets its own size.
     ''' </summary>
     Private Sub LayoutPrimaryComboBox()
-        Dim toolHolder As DataDynamics.ActiveReports.Toolbar.PlaceHolder = SharedHolder137.Execute()
+        Dim toolHolder As DataDynamics.ActiveReports.Toolbar.PlaceHolder = ToolbarPlaceHolderFactory.Execute()
         Dim holderSize As System.Drawing.Size
         ' holderSize is reused. It is filled here for the placeholder, then refilled below for the
         ' combo box.
@@ -16,26 +16,26 @@ Partial Public Class frmInvoiceDetail
         PlaceHolderSizeSetter.Invoke(toolHolder, holderSize)
         ' CType does not check that the stored integer is a defined ComboBoxStyle value, so an
         ' out-of-range number passes through unchanged.
-        Holder07.Invoke(_cmbCustomer, CType(ResourceReader.ReadInt32(72680), System.Windows.Forms.ComboBoxStyle))
+        ComboBoxDropDownStyleSetter.Invoke(_cmbCustomer, CType(ResourceReader.ReadInt32(72680), System.Windows.Forms.ComboBoxStyle))
         ' The eleven entries are added in this order, so their order is the combo box's item
         ' order.
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62308))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62329))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62350))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62371))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62392))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62413))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62434))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62455))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62476))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62497))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_cmbCustomer), StringTable2.GetString(62520))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62308))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62329))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62350))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62371))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62392))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62413))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62434))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62455))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62476))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62497))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62520))
         AppearanceHelper.Invoke(_cmbCustomer, ResourceReader.ReadInt32(72684))
         ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72688), ResourceReader.ReadInt32(72692))
         SalesHolder.Invoke(_cmbCustomer, holderSize)
         LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _cmbCustomer)
         MarginSettingHolder.Invoke(toolHolder, ResourceReader.ReadInt32(72696))
-        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(_viewerOne)), ResourceReader.ReadInt32(72700), toolHolder)
+        ToolbarToolInserter.Invoke(ViewerToolsReader.Invoke(ViewerToolbarGetter.Invoke(_viewerOne)), ResourceReader.ReadInt32(72700), toolHolder)
     End Sub
 
     ''' <summary>
@@ -43,21 +43,21 @@ Partial Public Class frmInvoiceDetail
     ''' first four primary entries, so editing one of those ids changes both lists.
     ''' </summary>
     Private Sub LayoutSecondaryComboBox()
-        Dim toolHolder As DataDynamics.ActiveReports.Toolbar.PlaceHolder = SharedHolder137.Execute()
+        Dim toolHolder As DataDynamics.ActiveReports.Toolbar.PlaceHolder = ToolbarPlaceHolderFactory.Execute()
         Dim holderSize As System.Drawing.Size
         ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72704), ResourceReader.ReadInt32(72708))
         PlaceHolderSizeSetter.Invoke(toolHolder, holderSize)
-        Holder07.Invoke(_modeComboBox, CType(ResourceReader.ReadInt32(72712), System.Windows.Forms.ComboBoxStyle))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_modeComboBox), StringTable2.GetString(62308))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_modeComboBox), StringTable2.GetString(62329))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_modeComboBox), StringTable2.GetString(62350))
-        SlotHolder029.Invoke(InstanceHolder076.Invoke(_modeComboBox), StringTable2.GetString(62371))
+        ComboBoxDropDownStyleSetter.Invoke(_modeComboBox, CType(ResourceReader.ReadInt32(72712), System.Windows.Forms.ComboBoxStyle))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62308))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62329))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62350))
+        ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62371))
         AppearanceHelper.Invoke(_modeComboBox, ResourceReader.ReadInt32(72716))
         ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72720), ResourceReader.ReadInt32(72724))
         SalesHolder.Invoke(_modeComboBox, holderSize)
         LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _modeComboBox)
         MarginSettingHolder.Invoke(toolHolder, ResourceReader.ReadInt32(72728))
-        ProtectedSelfHolder023.Invoke(SalesHolder2.Invoke(InstanceHolder068.Invoke(_viewerOne)), ResourceReader.ReadInt32(72732), toolHolder)
+        ToolbarToolInserter.Invoke(ViewerToolsReader.Invoke(ViewerToolbarGetter.Invoke(_viewerOne)), ResourceReader.ReadInt32(72732), toolHolder)
     End Sub
 
     ''' <summary>
@@ -69,7 +69,7 @@ Partial Public Class frmInvoiceDetail
         ' a value derived from its own current selection.
         Dim matches As Boolean = SlotHolder078.Execute(PloverHolder.Invoke(cmbInvoiceType), CObj(ReceiptHolder.Invoke(cmbInvoiceType)), ResourceReader.ReadInt32(72736) <> 0)
         If matches Then
-            SlotHolder075.Invoke(cmbInvoiceStatus, Holder116.Invoke(cmbInvoiceType))
+            SlotHolder075.Invoke(cmbInvoiceStatus, LateBoundTextReader.Invoke(cmbInvoiceType))
         Else
             SlotHolder075.Invoke(cmbInvoiceStatus, SharedHolder062.Execute(PloverHolder.Invoke(cmbInvoiceStatus)))
         End If
@@ -113,10 +113,10 @@ Partial Public Class frmInvoiceDetail
             ' In this branch the combo box text is cleared before the reload, and a filter built
             ' from _invoiceId is applied after the list is loaded.
             If If(_isAdding, 1, 0) = ResourceReader.ReadInt32(72792) Then
-                InstanceHolder096.Invoke(cmbParty, String.Empty)
+                ComboBoxTextSetter.Invoke(cmbParty, String.Empty)
                 ComboBoxLoader.Invoke(_comboBoxData, cmbParty, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
                 filter = DayHolder.Execute(StringTable2.GetString(24958), SlotHolder009.Execute(_invoiceId))
-                Holder14.Invoke(_comboBoxData, cmbParty, filter, StringTable2.GetString(14220))
+                ComboBoxQueryTextSetter.Invoke(_comboBoxData, cmbParty, filter, StringTable2.GetString(14220))
             Else
                 ComboBoxLoader.Invoke(_comboBoxData, cmbParty, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
             End If
@@ -124,20 +124,20 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub HandlePrimaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _customerIdTextBox.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72796) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72796) Then
             ' Every key handler that matches its key calls SlotHolder130 with the same string id.
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(72800) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
             ' For all other characters, the flag comes from the typed character instead of a fixed
             ' value.
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub HandlePrimaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _customerIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72804) Then
-            StockTracker2.Invoke(e, ResourceReader.ReadInt32(72808) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(72808) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -150,17 +150,17 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub HandleSecondaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _invoiceIdTextBox.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72820) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72820) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(72824) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub HandleSecondaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _invoiceIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72828) Then
-            StockTracker2.Invoke(e, ResourceReader.ReadInt32(72832) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(72832) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -170,7 +170,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub HandleNavigationKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _bankRefTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72836) Then
-            StockTracker2.Invoke(e, ResourceReader.ReadInt32(72840) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(72840) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
             ' Unlike the other key-down handlers, this one also sets a flag on keys that do not

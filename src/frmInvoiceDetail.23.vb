@@ -60,11 +60,11 @@ Partial Public Class frmInvoiceDetail
     ''' The character is converted twice, once for the match and once for the fallback.
     ''' </summary>
     Private Sub ValidateNumericKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFirstAmount.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(72960) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(72960) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(72964) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Apply(e))))
+            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
         End If
     End Sub
 
@@ -93,14 +93,14 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub OnAmountChanged(sender As Object, e As EventArgs) Handles chkShowColumns.CheckedChanged
-        If BatchHolder2.Apply(chkShowColumns) Then
+        If CheckedStateReader.Invoke(chkShowColumns) Then
             ' Both branches look up the same two columns by name and differ only in the value they
             ' set.
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(72992) <> 0)
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(72996) <> 0)
+            MilestoneHolder.Apply(ColumnByNameGetter.Invoke(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(72992) <> 0)
+            MilestoneHolder.Apply(ColumnByNameGetter.Invoke(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(72996) <> 0)
         Else
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(73000) <> 0)
-            MilestoneHolder.Apply(InstanceHolder035.Apply(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(73004) <> 0)
+            MilestoneHolder.Apply(ColumnByNameGetter.Invoke(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(73000) <> 0)
+            MilestoneHolder.Apply(ColumnByNameGetter.Invoke(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(73004) <> 0)
         End If
         ' Totals are recalculated after the column change in either branch.
         RecalculateTotals()
@@ -108,22 +108,22 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub ConfigureAutoComplete(sender As Object, e As EventArgs) Handles chkSearchMode.CheckedChanged
         ' Paired with the call at the end of the method, so both branches run between the two.
-        Holder114.Apply(_searchTextBox)
+        TextResetter.Invoke(_searchTextBox)
         If BoolConverter.Apply(chkSearchMode) Then
             ' CType to an enum accepts any integer without checking it against the defined
             ' members.
-            InstanceHolder059.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73008), AutoCompleteMode))
-            QuoteHolder2.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73012), AutoCompleteSource))
+            AutoCompleteModeSetter.Invoke(_searchTextBox, CType(ResourceReader.ReadInt32(73008), AutoCompleteMode))
+            TextBoxAutoCompleteSourceSetter.Invoke(_searchTextBox, CType(ResourceReader.ReadInt32(73012), AutoCompleteSource))
             ' Each branch builds a new collection and fills it before passing it to _searchTextBox.
-            Dim items As AutoCompleteStringCollection = SelfHolder126.Execute()
+            Dim items As AutoCompleteStringCollection = AutoCompleteListFactory.Execute()
             LoadAutoCompleteItems(items)
-            InstanceHolder124.Apply(_searchTextBox, items)
+            AutoCompleteSourceSetter.Invoke(_searchTextBox, items)
         Else
-            InstanceHolder059.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73016), AutoCompleteMode))
-            QuoteHolder2.Apply(_searchTextBox, CType(ResourceReader.ReadInt32(73020), AutoCompleteSource))
-            Dim otherItems As AutoCompleteStringCollection = SelfHolder126.Execute()
+            AutoCompleteModeSetter.Invoke(_searchTextBox, CType(ResourceReader.ReadInt32(73016), AutoCompleteMode))
+            TextBoxAutoCompleteSourceSetter.Invoke(_searchTextBox, CType(ResourceReader.ReadInt32(73020), AutoCompleteSource))
+            Dim otherItems As AutoCompleteStringCollection = AutoCompleteListFactory.Execute()
             LoadAutoCompleteItems(otherItems)
-            InstanceHolder124.Apply(_searchTextBox, otherItems)
+            AutoCompleteSourceSetter.Invoke(_searchTextBox, otherItems)
         End If
         Holder043.Apply(_searchTextBox)
     End Sub
@@ -173,29 +173,29 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub ValidateDecimalKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSecondAmount.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73072) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73072) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73076) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Apply(e))))
+            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
         End If
     End Sub
 
     Private Sub ValidateIntegerKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTermDays.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73080) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73080) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73084) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Apply(e))))
+            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
         End If
     End Sub
 
     Private Sub ValidateSignedKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRoundOff.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73088) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73088) Then
             LoginValidator.Apply(e, ResourceReader.ReadInt32(73092) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Apply(e))))
+            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
         End If
     End Sub
 

@@ -20,12 +20,12 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub HandleKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSelection.KeyPress
-        If InstanceHolder036.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(73336) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(73336) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(73340) <> 0)
             SlotHolder130.Invoke(StringTable2.GetString(11733))
         Else
             ' Every other character gets its flag from IsWeekendDay on that same character.
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Invoke(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -35,8 +35,8 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub ApplyConvertedFilterClick(sender As Object, e As EventArgs) Handles dtpToDate.ValueChanged
         ' Fills the same label as ApplyFilterClick, but reads each date through ColumnWidthReader
-        ' and InstanceHolder070 first.
-        SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(InstanceHolder070.Invoke(ColumnWidthReader.Invoke(dtpFromDate)), InstanceHolder070.Invoke(ColumnWidthReader.Invoke(dtpToDate))))
+        ' and ValueToDateConverter first.
+        SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(ValueToDateConverter.Invoke(ColumnWidthReader.Invoke(dtpFromDate)), ValueToDateConverter.Invoke(ColumnWidthReader.Invoke(dtpToDate))))
     End Sub
 
     Private Sub ConfirmAndSaveClick(sender As Object, e As EventArgs) Handles chkConfirm.Click
@@ -47,9 +47,9 @@ Partial Public Class frmInvoiceDetail
         ElseIf BoolConverter.Invoke(chkConfirm) Then
             ' Both branches mark the same entry with the same text; the confirm box only picks the
             ' flag.
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73348) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73348) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73352) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73352) <> 0)
         End If
     End Sub
 End Class

@@ -36,11 +36,11 @@ Partial Public Class frmInvoiceDetail
             Support.DepositHolder.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73380) <> 0)
             ' This goes only to the five reformatted fields. txtClass5 and txtClassTotal keep
             ' their current value.
-            Support.SlotHolder109.Invoke(txtClass4, Support.InstanceHolder110.Call())
-            Support.SlotHolder109.Invoke(txtClass1, Support.InstanceHolder110.Call())
-            Support.SlotHolder109.Invoke(txtClass2, Support.InstanceHolder110.Call())
-            Support.SlotHolder109.Invoke(txtClass6, Support.InstanceHolder110.Call())
-            Support.SlotHolder109.Invoke(txtClass3, Support.InstanceHolder110.Call())
+            Support.BackColorSetter.Invoke(txtClass4, Support.WhiteColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtClass1, Support.WhiteColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtClass2, Support.WhiteColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtClass6, Support.WhiteColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtClass3, Support.WhiteColorGetter.Invoke())
             Support.EditableFlagSetter.Invoke(txtClass4, Support.ResourceReader.ReadInt32(73384) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass1, Support.ResourceReader.ReadInt32(73388) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass5, Support.ResourceReader.ReadInt32(73392) <> 0)
@@ -51,10 +51,10 @@ Partial Public Class frmInvoiceDetail
             Dim dgv As DataGridViewX = _dataGridView
             ' The three product-grid columns are looked up by name. These keys must match the
             ' grid's column names in both branches.
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73412) <> 0)
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73416) <> 0)
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73420) <> 0)
-            dgv = Support.GridHolder3.Grid
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73412) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73416) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73420) <> 0)
+            dgv = Support.DataGridViewXHolder.Grid
             Support.Holder043.Invoke(txtClass4)
         Else
             ' This is the same read, convert and write-back step as the checked branch, but with
@@ -71,11 +71,11 @@ Partial Public Class frmInvoiceDetail
             Support.DepositHolder.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73440) <> 0)
             Support.DepositHolder.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73444) <> 0)
             Support.DepositHolder.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73448) <> 0)
-            Support.SlotHolder109.Invoke(txtClass4, Support.ParcelHolder.Call())
-            Support.SlotHolder109.Invoke(txtClass1, Support.ParcelHolder.Call())
-            Support.SlotHolder109.Invoke(txtClass2, Support.ParcelHolder.Call())
-            Support.SlotHolder109.Invoke(txtClass6, Support.ParcelHolder.Call())
-            Support.SlotHolder109.Invoke(txtClass3, Support.ParcelHolder.Call())
+            Support.BackColorSetter.Invoke(txtClass4, Support.ParcelHolder.Call())
+            Support.BackColorSetter.Invoke(txtClass1, Support.ParcelHolder.Call())
+            Support.BackColorSetter.Invoke(txtClass2, Support.ParcelHolder.Call())
+            Support.BackColorSetter.Invoke(txtClass6, Support.ParcelHolder.Call())
+            Support.BackColorSetter.Invoke(txtClass3, Support.ParcelHolder.Call())
             Support.EditableFlagSetter.Invoke(txtClass4, Support.ResourceReader.ReadInt32(73452) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass1, Support.ResourceReader.ReadInt32(73456) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass5, Support.ResourceReader.ReadInt32(73460) <> 0)
@@ -84,10 +84,10 @@ Partial Public Class frmInvoiceDetail
             Support.EditableFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73472) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73476) <> 0)
             Dim dgv As DataGridViewX = _dataGridView
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73480) <> 0)
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73484) <> 0)
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73488) <> 0)
-            dgv = Support.GridHolder3.Grid
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73480) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73484) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73488) <> 0)
+            dgv = Support.DataGridViewXHolder.Grid
             ' Totals are recomputed only in this state. The call runs last, after every field and
             ' column has been switched.
             RecalculateTotals()

@@ -25,32 +25,32 @@ Partial Public Class frmInvoiceMain
 
             GridRefresher.Invoke(gridViewInvMain)
             CostCenters.Invoke(QuantityRounder.Invoke(gridViewInvMain))
-            Holder112.Invoke(DepartmentHolder.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77852) <> 0)
+            ShowGroupedColumnsSetter.Invoke(DepartmentHolder.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77852) <> 0)
             ' Each column is looked up by name twice, once per call, so a name with no matching
             ' column fails here.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27406)), ResourceReader.ReadInt32(77856))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27406)), ResourceReader.ReadInt32(77856))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27406)), ResourceReader.ReadInt32(77860) <> 0)
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(17178)), ResourceReader.ReadInt32(77864))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(17178)), ResourceReader.ReadInt32(77864))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(17178)), ResourceReader.ReadInt32(77868) <> 0)
 
             ' Each group summary item is created, configured, and then added to the view.
             ' totalItem and extraItem are also tied to the column found under their own field
             ' name, so that name must exist in the grid.
-            groupItem = Holder120.Execute()
-            Holder084.Invoke(groupItem, StringTable2.GetString(17178))
+            groupItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(groupItem, StringTable2.GetString(17178))
             ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), groupItem)
             ' The footer mode is set after the first item is added and before the other two.
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77872), GroupFooterShowMode))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77872), GroupFooterShowMode))
 
-            totalItem = Holder120.Execute()
-            Holder084.Invoke(totalItem, StringTable2.GetString(137844))
+            totalItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(totalItem, StringTable2.GetString(137844))
             SummaryTypeSetter.Invoke(totalItem, CType(ResourceReader.ReadInt32(77876), SummaryItemType))
             ScheduleHolder.Invoke(totalItem, StringTable2.GetString(139273))
             QuarryHolder.Invoke(totalItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(137844)))
             ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), totalItem)
 
-            extraItem = Holder120.Execute()
-            Holder084.Invoke(extraItem, StringTable2.GetString(18436))
+            extraItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(extraItem, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(extraItem, CType(ResourceReader.ReadInt32(77880), SummaryItemType))
             ScheduleHolder.Invoke(extraItem, StringTable2.GetString(139318))
             QuarryHolder.Invoke(extraItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(18436)))
@@ -63,7 +63,7 @@ Partial Public Class frmInvoiceMain
 
         If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77884) Then
             Try
-                SaveFD = SelfHolder002.Execute()
+                SaveFD = SaveFileDialogFactory.Execute()
                 ' The progress panel is switched here and switched back after the Try block, so a
                 ' caught exception still restores it.
                 ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77888) <> 0)
@@ -73,9 +73,9 @@ Partial Public Class frmInvoiceMain
                 Else
                     ReorderRules.Invoke(SaveFD, StringTable2.GetString(33835))
                 End If
-                ProtectedSelfHolder053.Invoke(SaveFD, StringTable2.GetString(33872))
+                FileDialogTitleSetter.Invoke(SaveFD, StringTable2.GetString(33872))
                 PriceHistory.Invoke(SaveFD, StringTable2.GetString(33909))
-                SlotHolder094.Invoke(SaveFD, StringDateHelpers.NormalizeText(SelfHolder074.Execute()))
+                DialogFileNameSetter.Invoke(SaveFD, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
                 ReportFilter.Invoke(SaveFD, ResourceReader.ReadInt32(77896) <> 0)
 
                 ' Nothing is written unless the dialog result equals the configured value, so
@@ -83,21 +83,21 @@ Partial Public Class frmInvoiceMain
                 If CInt(BranchHolder.Invoke(SaveFD)) = ResourceReader.ReadInt32(77900) Then
                     ' The chosen path decides which of the two export calls writes the grid.
                     If SlotHolder106.Execute(Formatter.Execute(AuditHolder.Invoke(SaveFD), ResourceReader.ReadInt32(77904)), StringTable2.GetString(33918), ResourceReader.ReadInt32(77908) <> 0) = ResourceReader.ReadInt32(77912) Then
-                        Holder107.Invoke(gridInvMain, AuditHolder.Invoke(SaveFD))
+                        GridXlsExporter.Invoke(gridInvMain, AuditHolder.Invoke(SaveFD))
                     Else
-                        ReceiptHolder2.Invoke(gridInvMain, AuditHolder.Invoke(SaveFD))
+                        GridXlsxExporter.Invoke(gridInvMain, AuditHolder.Invoke(SaveFD))
                     End If
 
                     ' The file is opened only after the export call returns, so the file is
                     ' complete before it is opened. The returned process is not waited on.
-                    Using Processrun As System.Diagnostics.Process = InstanceHolder146.Execute(AuditHolder.Invoke(SaveFD))
+                    Using Processrun As System.Diagnostics.Process = ProcessStarter.Execute(AuditHolder.Invoke(SaveFD))
                     End Using
                 End If
 
             Catch ex As Exception
                 ' Any failure in the dialog, export or open is shown in a message box and does not
                 ' propagate.
-                Dim result As DialogResult = SelfHolder112.Execute(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+                Dim result As DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
             ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77924) <> 0)
@@ -112,30 +112,30 @@ Partial Public Class frmInvoiceMain
         If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77928) Then
             ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77932) <> 0)
             Try
-            SaveFD = SelfHolder002.Execute()
+            SaveFD = SaveFileDialogFactory.Execute()
 
             ReorderRules.Invoke(SaveFD, StringTable2.GetString(33925))
-            ProtectedSelfHolder053.Invoke(SaveFD, StringTable2.GetString(33968))
+            FileDialogTitleSetter.Invoke(SaveFD, StringTable2.GetString(33968))
             PriceHistory.Invoke(SaveFD, StringTable2.GetString(34003))
-            SlotHolder094.Invoke(SaveFD, StringDateHelpers.NormalizeText(SelfHolder074.Execute()))
+            DialogFileNameSetter.Invoke(SaveFD, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
             ReportFilter.Invoke(SaveFD, ResourceReader.ReadInt32(77936) <> 0)
 
             If CInt(BranchHolder.Invoke(SaveFD)) = ResourceReader.ReadInt32(77940) Then
                 ' This view setting is changed before the link is built and is not changed back in
                 ' this method.
-                InstanceHolder120.Invoke(ControlAccessor.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77944) <> 0)
+                PrintAutoWidthSetter.Invoke(ControlAccessor.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77944) <> 0)
 
-                PrintSys = SelfHolder093.Execute()
+                PrintSys = PrintingSystemFactory.Execute()
                 Rpt = ListItemFactory.Execute(PrintSys)
                 Try
                 BellHolder.Invoke(Rpt, gridInvMain)
 
                 ' The link is built over gridInvMain first, and this call runs before the file is
                 ' written to the chosen path.
-                SlotHolder121.Invoke(Rpt)
-                ProtectedSelfHolder071.Invoke(Holder1252.Invoke(Rpt), AuditHolder.Invoke(SaveFD))
+                PrintLinkDocumentCreator.Invoke(Rpt)
+                PdfExporter.Invoke(PrintingSystemReader.Invoke(Rpt), AuditHolder.Invoke(SaveFD))
 
-                Using Processrun As System.Diagnostics.Process = InstanceHolder146.Execute(AuditHolder.Invoke(SaveFD))
+                Using Processrun As System.Diagnostics.Process = ProcessStarter.Execute(AuditHolder.Invoke(SaveFD))
                 End Using
                 Finally
                     Rpt.Dispose()
@@ -144,7 +144,7 @@ Partial Public Class frmInvoiceMain
             End If
 
             Catch ex As Exception
-                Dim result As DialogResult = SelfHolder112.Execute(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+                Dim result As DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
             ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77948) <> 0)
@@ -157,21 +157,21 @@ Partial Public Class frmInvoiceMain
         If If(DatabaseModule.IsInitialized, 1, 0) <> ResourceReader.ReadInt32(77952) Then
             GridBinder.Invoke(gridInvMain, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(77956)), AppFlags.CurrentFlag))
             ConfigureGridColumns2()
-            SlotHolder023.Invoke(Me)
+            LayoutPerformer.Invoke(Me)
             GridRefresher.Invoke(gridViewInvMain)
             CostCenters.Invoke(QuantityRounder.Invoke(gridViewInvMain))
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(11681)), ResourceReader.ReadInt32(77960))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77964), GroupFooterShowMode))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(11681)), ResourceReader.ReadInt32(77960))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77964), GroupFooterShowMode))
 
-            Dim SumItem As GridGroupSummaryItem = Holder120.Execute()
-            Holder084.Invoke(SumItem, StringTable2.GetString(17178))
+            Dim SumItem As GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(SumItem, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(SumItem, CType(ResourceReader.ReadInt32(77968), SummaryItemType))
             ScheduleHolder.Invoke(SumItem, StringTable2.GetString(31885))
             ' This first item, unlike Sum2, is not tied to a column.
             ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), SumItem)
 
-            Dim Sum2 As GridGroupSummaryItem = Holder120.Execute()
-            Holder084.Invoke(Sum2, StringTable2.GetString(27584))
+            Dim Sum2 As GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(Sum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(Sum2, CType(ResourceReader.ReadInt32(77972), SummaryItemType))
             ScheduleHolder.Invoke(Sum2, StringTable2.GetString(31930))
             QuarryHolder.Invoke(Sum2, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27584)))

@@ -18,7 +18,7 @@ Partial Public Class frmInvoiceMain
             ' the table is built from the value left by the earlier change.
             GridBinder.Attach(InvoiceGrid, BuildInvoiceTable2(ConstantTable.ReadInt32(74924) <> 0, DatabaseModule.LongValue))
             Call InitializeInvoiceGrid()
-            SlotHolder023.Attach(Me)
+            LayoutPerformer.Invoke(Me)
         Else
             Call LoadInvoiceGrid()
         End If
@@ -44,7 +44,7 @@ Partial Public Class frmInvoiceMain
             Case ConstantTable.ReadInt32(74948)
                 Call SaveInvoice(sender, e)
             Case ConstantTable.ReadInt32(74952)
-                StockTracker2.Attach(e, ConstantTable.ReadInt32(74956) <> 0)
+                KeyHandledSetter.Invoke(e, ConstantTable.ReadInt32(74956) <> 0)
             Case ConstantTable.ReadInt32(74960)
                 Call HandleSaveClick(sender, e)
             Case ConstantTable.ReadInt32(74964)
@@ -59,14 +59,14 @@ Partial Public Class frmInvoiceMain
     Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CByte throws OverflowException if the stored value lies outside 0 to 255.
         FuelHolder.Run(LocaleHolder.Run(StringTable2.GetString(538), ConstantTable.ReadSingle(74968), CType(ConstantTable.ReadInt32(74972), System.Drawing.FontStyle), CType(ConstantTable.ReadInt32(74976), System.Drawing.GraphicsUnit), CByte(ConstantTable.ReadInt32(74980))))
-        Holder049.Attach(Me, ConstantTable.ReadInt32(74984) <> 0)
+        ControlBoxSetter.Invoke(Me, ConstantTable.ReadInt32(74984) <> 0)
         VesperHolder.Attach(Me, ConstantTable.ReadInt32(74988) <> 0)
         DrinkHolder.Attach(Me, ConstantTable.ReadInt32(74992) <> 0)
         DimensionHolder.Attach(Me, CType(ConstantTable.ReadInt32(74996), System.Windows.Forms.FormBorderStyle))
         CurrencyHolder.Attach(Me, StringTable2.GetString(27277))
         DatabaseModule.IsUpdating = ConstantTable.ReadInt32(75000) <> 0
         ModuleHolder.Attach(SearchDateControl, "")
-        AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(SearchDateControl) + InstanceHolder021.Attach(SearchDateControl) + ConstantTable.ReadInt32(75004))
+        AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(SearchDateControl) + ControlWidthReader.Invoke(SearchDateControl) + ConstantTable.ReadInt32(75004))
         Holder043.Attach(FirstInputControl)
         Call InitializeInvoiceGrid()
         DiscountRule.Attach(InvoiceDateControl, YearEndHolder.Run())

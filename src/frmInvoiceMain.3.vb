@@ -42,14 +42,14 @@ Partial Public Class frmInvoiceMain
             DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(104209) & SelfHolder007.Execute(RecordStore.Defaults.Current) & StringTable2.GetString(104120)
         End If
         Try
-            If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(75156) Then Holder081.Invoke(DatabaseModule.Connection)
+            If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(75156) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
             lngRecordCount = IngredientHolder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), txtDetail)
             If If(lngRecordCount = ResourceReader.ReadInt32(75160), 1, 0) = ResourceReader.ReadInt32(75164) Then
                 ModuleHolder.Invoke(lblRecordCount, StringTable2.GetString(29531) & SlotHolder026.Execute(lngRecordCount, StringTable2.GetString(35940)) & StringTable2.GetString(35949))
             Else
                 ModuleHolder.Invoke(lblRecordCount, StringTable2.GetString(35966))
             End If
-            AddressHolder.Invoke(lblInfo, CompanyHolder.Invoke(lblRecordCount) + InstanceHolder021.Invoke(lblRecordCount) + ResourceReader.ReadInt32(75168))
+            AddressHolder.Invoke(lblInfo, CompanyHolder.Invoke(lblRecordCount) + ControlWidthReader.Invoke(lblRecordCount) + ResourceReader.ReadInt32(75168))
             objMainView = txtDetail_DetailGrid
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75172)), StringTable2.GetString(27322))
             ReceiptPrinter2.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75176)), CBool(ResourceReader.ReadInt32(75180)))
@@ -58,44 +58,44 @@ Partial Public Class frmInvoiceMain
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75196)), StringTable2.GetString(27379))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75200)), StringTable2.GetString(27431))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75204)), StringTable2.GetString(12823))
-            ClaimHolder2.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75208))), CType(ResourceReader.ReadInt32(75212), FormatType))
-            ValueConverter.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75216))), StringTable2.GetString(22572))
+            FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75208))), CType(ResourceReader.ReadInt32(75212), FormatType))
+            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75216))), StringTable2.GetString(22572))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75220)), StringTable2.GetString(36003))
-            ClaimHolder2.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75224))), CType(ResourceReader.ReadInt32(75228), FormatType))
-            ValueConverter.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75232))), StringTable2.GetString(22572))
+            FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75224))), CType(ResourceReader.ReadInt32(75228), FormatType))
+            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75232))), StringTable2.GetString(22572))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75236)), StringTable2.GetString(85227))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75240)), StringTable2.GetString(13209))
-            ClaimHolder2.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75244))), CType(ResourceReader.ReadInt32(75248), FormatType))
-            ValueConverter.Invoke(ProtectedSelfHolder100.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75252))), StringTable2.GetString(36076))
-            ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder095.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75256)))), CType(ResourceReader.ReadInt32(75260), HorzAlignment))
-            ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder57.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75264)))), CType(ResourceReader.ReadInt32(75268), HorzAlignment))
-            ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder095.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75272)))), CType(ResourceReader.ReadInt32(75276), HorzAlignment))
-            ProtectedSelfHolder104.Invoke(ProtectedSelfHolder125.Invoke(Holder57.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75280)))), CType(ResourceReader.ReadInt32(75284), HorzAlignment))
+            FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75244))), CType(ResourceReader.ReadInt32(75248), FormatType))
+            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75252))), StringTable2.GetString(36076))
+            HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75256)))), CType(ResourceReader.ReadInt32(75260), HorzAlignment))
+            HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75264)))), CType(ResourceReader.ReadInt32(75268), HorzAlignment))
+            HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75272)))), CType(ResourceReader.ReadInt32(75276), HorzAlignment))
+            HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75280)))), CType(ResourceReader.ReadInt32(75284), HorzAlignment))
             For intIndex = ResourceReader.ReadInt32(75288) To ResourceReader.ReadInt32(75300) Step ResourceReader.ReadInt32(75296)
                 ReceiptPrinter2.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), intIndex), CBool(ResourceReader.ReadInt32(75292)))
             Next
-            GridViewInfo = GridViewDirectCaster.CastToGridView(Holder32.Invoke(txtDetail))
+            GridViewInfo = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(txtDetail))
             objDetailView = GridViewInfo
             DeliveryRoutes.Invoke(DepartmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75304)))
-            Holder006.Invoke(ProtectedSelfHolder123.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75308)))
+            GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75308)))
             SupplierHolder.Invoke(AppointmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75312)))
             TableOrders.Invoke(AppointmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75316)))
-            objDetailView = GridHolder4.Grid
+            objDetailView = SharedGridViewHolder.Grid
             objChildView = txtDetail_DetailGrid
             AutoWidthSetter.Invoke(objChildView, ResourceReader.ReadInt32(75320))
             ImportReader.Invoke(objChildView, ResourceReader.ReadInt32(75324))
             WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75328)))
-            TaxHolder.Invoke(ProtectedSelfHolder125.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(objChildView))), CType(ResourceReader.ReadInt32(75332), WordWrap))
+            TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(objChildView))), CType(ResourceReader.ReadInt32(75332), WordWrap))
             PagerHolder.Invoke(DepartmentHolder.Invoke(objChildView), CType(ResourceReader.ReadInt32(75336), DefaultBoolean))
-            InstanceHolder138.Invoke(DepartmentHolder.Invoke(objChildView), CType(ResourceReader.ReadInt32(75340), DefaultBoolean))
+            HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(objChildView), CType(ResourceReader.ReadInt32(75340), DefaultBoolean))
             TernHolder.Invoke(DepartmentHolder.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75344)))
-            ProtectedSelfHolder084.Invoke(objChildView, CType(ResourceReader.ReadInt32(75348), DrawFocusRectStyle))
-            ProtectedSelfHolder011.Invoke(BarcodeScanner.Invoke(Holder096.Invoke(InstanceHolder092.Invoke(objChildView))), CBool(ResourceReader.ReadInt32(75352)))
-            Holder094.Invoke(QuailHolder.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75356)))
+            FocusRectStyleSetter.Invoke(objChildView, CType(ResourceReader.ReadInt32(75348), DrawFocusRectStyle))
+            UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(objChildView))), CBool(ResourceReader.ReadInt32(75352)))
+            FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75356)))
             YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75360)))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CType(ResourceReader.ReadInt32(75364), GroupFooterShowMode))
-            objChildView = GridHolder4.Grid
-            objMainView = GridHolder4.Grid
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CType(ResourceReader.ReadInt32(75364), GroupFooterShowMode))
+            objChildView = SharedGridViewHolder.Grid
+            objMainView = SharedGridViewHolder.Grid
         Catch objErr As Exception
             MsgBox(ExceptionMessage.Invoke(objErr), CType(ResourceReader.ReadInt32(75368), MsgBoxStyle), PayloadHolder.Payload)
         End Try
@@ -104,16 +104,16 @@ Partial Public Class frmInvoiceMain
         GridRefresher.Invoke(txtDetail_DetailGrid)
         CostCenters.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid))
         YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(txtDetail_DetailGrid), CBool(ResourceReader.ReadInt32(75372)))
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75376), GroupFooterShowMode))
-        colSummary1 = SharedHolder129.Execute()
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75376), GroupFooterShowMode))
+        colSummary1 = GridColumnFactory.Invoke()
         colSummary1 = CypressHolder.Invoke(UnitHolder.Invoke(txtDetail_DetailGrid), StringTable2.GetString(27584))
-        SummaryTypeSetter.Invoke(Holder003.Invoke(colSummary1), CType(ResourceReader.ReadInt32(75380), SummaryItemType))
-        ScheduleHolder.Invoke(Holder003.Invoke(colSummary1), StringTable2.GetString(31518))
+        SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(colSummary1), CType(ResourceReader.ReadInt32(75380), SummaryItemType))
+        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(colSummary1), StringTable2.GetString(31518))
         WatermarkHolder.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75384), SummaryItemType), StringTable2.GetString(27584))
-        colSummary2 = SharedHolder129.Execute()
+        colSummary2 = GridColumnFactory.Invoke()
         colSummary2 = CypressHolder.Invoke(UnitHolder.Invoke(txtDetail_DetailGrid), StringTable2.GetString(55459))
-        SummaryTypeSetter.Invoke(Holder003.Invoke(colSummary2), CType(ResourceReader.ReadInt32(75388), SummaryItemType))
-        ScheduleHolder.Invoke(Holder003.Invoke(colSummary2), StringTable2.GetString(31559))
+        SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(colSummary2), CType(ResourceReader.ReadInt32(75388), SummaryItemType))
+        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(colSummary2), StringTable2.GetString(31559))
         WatermarkHolder.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75392), SummaryItemType), StringTable2.GetString(55459))
     End Sub
 End Class

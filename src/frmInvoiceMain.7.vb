@@ -19,41 +19,41 @@ Partial Public Class frmInvoiceMain
       ' is not caught here.
       Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76388) <> 0)
 
-      Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76392), GroupFooterShowMode))
+      Support.GroupFooterModeSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76392), GroupFooterShowMode))
 
       Dim colTotalExclCurTax As DevExpress.XtraGrid.Columns.GridColumn
 
-      Dim colTotalInclTax As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
+      Dim colTotalInclTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
       colTotalInclTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(18436))
 
       ' The group summary added below uses the same field name as this column, so a field change
       ' must be made in both places.
-      Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colTotalInclTax), CType(Support.ResourceReader.ReadInt32(76396), DevExpress.Data.SummaryItemType))
+      Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalInclTax), CType(Support.ResourceReader.ReadInt32(76396), DevExpress.Data.SummaryItemType))
 
-      Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colTotalInclTax), Support.StringTable2.GetString(31600))
+      Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalInclTax), Support.StringTable2.GetString(31600))
 
       Dim sumTotalInclTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
 
-      colTotalExclCurTax = Support.SharedHolder129.Run()
+      colTotalExclCurTax = Support.GridColumnFactory.Invoke()
 
       colTotalExclCurTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27700))
 
-      Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colTotalExclCurTax), CType(Support.ResourceReader.ReadInt32(76404), DevExpress.Data.SummaryItemType))
+      Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalExclCurTax), CType(Support.ResourceReader.ReadInt32(76404), DevExpress.Data.SummaryItemType))
 
-      Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colTotalExclCurTax), Support.StringTable2.GetString(31518))
+      Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalExclCurTax), Support.StringTable2.GetString(31518))
 
       Dim sumTotalExclCurTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
 
-      Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
+      Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
       ' The non-credit tax column gets the same field, summary and format in both layouts; keep
       ' GroupAllDataTax in step.
       colNonCreditTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(17092))
 
-      Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colNonCreditTax), CType(Support.ResourceReader.ReadInt32(76412), DevExpress.Data.SummaryItemType))
+      Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), CType(Support.ResourceReader.ReadInt32(76412), DevExpress.Data.SummaryItemType))
 
-      Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
+      Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
       Dim sumNonCreditTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
@@ -70,54 +70,54 @@ Partial Public Class frmInvoiceMain
 
         Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76420) <> 0)
 
-        Support.Holder055.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76424), GroupFooterShowMode))
+        Support.GroupFooterModeSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76424), GroupFooterShowMode))
 
-        Dim colTotal As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
+        Dim colTotal As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
         colTotal = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27584))
 
-        Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colTotal), CType(Support.ResourceReader.ReadInt32(76428), DevExpress.Data.SummaryItemType))
+        Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotal), CType(Support.ResourceReader.ReadInt32(76428), DevExpress.Data.SummaryItemType))
 
-        Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colTotal), Support.StringTable2.GetString(31518))
+        Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotal), Support.StringTable2.GetString(31518))
 
         Dim sumTotal As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
 
         Dim colTax As DevExpress.XtraGrid.Columns.GridColumn
 
-        Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
+        Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
         colNonCreditTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(17092))
 
-        Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colNonCreditTax), CType(Support.ResourceReader.ReadInt32(76436), DevExpress.Data.SummaryItemType))
+        Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), CType(Support.ResourceReader.ReadInt32(76436), DevExpress.Data.SummaryItemType))
 
-        Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
+        Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
         Dim sumNonCreditTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
-        Dim colCurTax As DevExpress.XtraGrid.Columns.GridColumn = Support.SharedHolder129.Run()
+        Dim colCurTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
         colCurTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(32714))
 
-        Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colCurTax), CType(Support.ResourceReader.ReadInt32(76444), DevExpress.Data.SummaryItemType))
+        Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colCurTax), CType(Support.ResourceReader.ReadInt32(76444), DevExpress.Data.SummaryItemType))
 
-        Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colCurTax), Support.StringTable2.GetString(31518))
+        Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colCurTax), Support.StringTable2.GetString(31518))
 
         Dim sumCurTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
 
-        colTax = Support.SharedHolder129.Run()
+        colTax = Support.GridColumnFactory.Invoke()
 
         colTax = Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(134567))
 
-        Support.SummaryTypeSetter.Invoke(Support.Holder003.Invoke(colTax), CType(Support.ResourceReader.ReadInt32(76452), DevExpress.Data.SummaryItemType))
+        Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTax), CType(Support.ResourceReader.ReadInt32(76452), DevExpress.Data.SummaryItemType))
 
-        Support.ScheduleHolder.Invoke(Support.Holder003.Invoke(colTax), Support.StringTable2.GetString(31518))
+        Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTax), Support.StringTable2.GetString(31518))
 
         Dim sumTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
 
     End Sub
 
     Private Sub OnMainFormShown(sender As Object, e As EventArgs) Handles btnExit.Click
-        Support.SlotHolder062.Invoke(Me)
+        Support.ObjectDisposer.Invoke(Me)
     End Sub
 
     Private Sub OnBlankEvent(sender As Object, e As EventArgs)
@@ -155,9 +155,9 @@ Partial Public Class frmInvoiceMain
             Support.DatabaseModule.SqlText = Support.StringTable2.GetString(31633)
             ' The count query runs only in quiet mode; a result above the stored limit shows a
             ' message and leaves before any flag changes or the detail window opens.
-            check = Support.ProtectedSelfHolder081.Invoke(_dataBase, Support.DatabaseModule.SqlText) > Support.ResourceReader.ReadInt32(76472)
+            check = Support.RecordCountReader.Invoke(_dataBase, Support.DatabaseModule.SqlText) > Support.ResourceReader.ReadInt32(76472)
             If check Then
-                Support.SelfHolder112.Run(Support.StringTable2.GetString(73233), Support.StringTable2.GetString(9311), CType(Support.ResourceReader.ReadInt32(76476), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(76480), MessageBoxIcon))
+                Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(73233), Support.StringTable2.GetString(9311), CType(Support.ResourceReader.ReadInt32(76476), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(76480), MessageBoxIcon))
                 Exit Sub
             End If
         End If
@@ -178,7 +178,7 @@ Partial Public Class frmInvoiceMain
                 ' columns of the new table; keep each pair together.
                 Support.GridBinder.Invoke(GrdInvoices, BuildInvoiceTable2(Support.ResourceReader.ReadInt32(76500) <> 0, Support.ResourceReader.ReadInt32(76504)))
                 InitializeInvoiceGrid()
-                Support.SlotHolder023.Invoke(Me)
+                Support.LayoutPerformer.Invoke(Me)
             Else
                 Support.GridBinder.Invoke(GrdInvoices, BuildInvoiceTable(Support.ResourceReader.ReadInt32(76508) <> 0, Support.ResourceReader.ReadInt32(76512)))
                 ConfigureGridColumns()
@@ -203,10 +203,10 @@ Partial Public Class frmInvoiceMain
             Try
                 ' The value is read from a GrdView cell found by column name and stays in
                 ' _cachedTicks after the handler ends.
-                _cachedTicks = Support.Holder23.Run(Support.SelfHolder134.Invoke(Support.CriteriaBuilder.Invoke(GrdView, Support.ProtectedSelfHolder041.Invoke(GrdView), Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27322)))))
-                ' The plain Or evaluates both tests, so Holder011 always sees _cachedTicks; either
+                _cachedTicks = Support.ValueToDoubleConverter.Invoke(Support.SelfHolder134.Invoke(Support.CriteriaBuilder.Invoke(GrdView, Support.FocusedRowHandleReader.Invoke(GrdView), Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27322)))))
+                ' The plain Or evaluates both tests, so NothingChecker always sees _cachedTicks; either
                 ' test being true ends the handler before any flag is written.
-                skip = Support.Holder011.Run(_cachedTicks) Or If(_cachedTicks > Support.ResourceReader.ReadInt32(76528), 1, 0) = Support.ResourceReader.ReadInt32(76532)
+                skip = Support.NothingChecker.Run(_cachedTicks) Or If(_cachedTicks > Support.ResourceReader.ReadInt32(76528), 1, 0) = Support.ResourceReader.ReadInt32(76532)
                 If skip Then
                     Exit Sub
                 End If

@@ -227,9 +227,9 @@ Partial Public Class frmInvoiceMain
         SaveAndOpenExportedFile(sender, e)
     End Sub
 
-    ''' <summary>Closing the list disposes it and refreshes it, as SlotHolder062 and XericHolder do.</summary>
+    ''' <summary>Closing the list disposes it and refreshes it, as ObjectDisposer and XericHolder do.</summary>
     Private Sub CheckUpdate_Bill(ByVal window As Form)
-        SlotHolder062.Invoke(window)
+        ObjectDisposer.Invoke(window)
     End Sub
 
     Private Sub unSelectToolMain(ByVal window As Form)

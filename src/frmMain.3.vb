@@ -17,45 +17,45 @@ Partial Public Class frmMain
         Dim storedValue As Integer
         Dim setting As String
         Try
-            ' Holder081 is applied to the connection only when YewHolder's result matches the
+            ' ConnectionOpener is applied to the connection only when YewHolder's result matches the
             ' stored constant. Otherwise the connection is used as it stands.
             If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ReadInt32(82088) Then
-                Holder081.Invoke(DatabaseModule.Connection)
+                ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
             ' Command and reader are held in DatabaseModule's shared fields rather than locals, so
             ' they replace whatever those fields held before.
             DatabaseModule.Command = JuniperHolder.Execute(GetString(149265), DatabaseModule.Connection)
-            DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            DatabaseModule.Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             Try
             ' Every row is read, and storedValue is overwritten on each row where RavenHolder is
             ' true, so the last such row wins. If no row qualifies, storedValue keeps its Integer
             ' default of 0 for the comparison in the second block.
-            While InstanceHolder109.Invoke(DatabaseModule.Reader)
+            While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
                 If RavenHolder.Invoke(DatabaseModule.Reader) Then
                     ' The chain ends in CInt, which rounds a fraction to the nearest even integer
                     ' (2.5 gives 2, 3.5 gives 4). It throws if the value cannot be converted or is
                     ' outside the Int32 range. Either throw lands in the catch below, and
                     ' storedValue keeps the value it had before this row.
-                    storedValue = CInt(AccountHolder2.Execute(RowanHolder.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, GetString(149354))))))
+                    storedValue = CInt(WholeNumberRounder.Execute(RowanHolder.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, GetString(149354))))))
                 End If
             End While
             Finally
             ReaderCloser.Invoke(DatabaseModule.Reader)
-            SlotHolder062.Invoke(DatabaseModule.Command)
+            ObjectDisposer.Invoke(DatabaseModule.Command)
             End Try
         Catch ex As Exception
             ' The message text comes from the exception through ConsignmentHolder. Buttons and
             ' icon are cast from stored integers; CType to an enum does not range-check, so an
             ' out-of-range value still casts without error.
-            SelfHolder112.Execute(ConsignmentHolder.Invoke(ex), GetString(3688), CType(ReadInt32(82092), MessageBoxButtons), CType(ReadInt32(82096), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), GetString(3688), CType(ReadInt32(82092), MessageBoxButtons), CType(ReadInt32(82096), MessageBoxIcon))
             ' Mirrors the check before the query: ColorTheme is applied to the connection only
             ' when YewHolder's result matches this constant.
             If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ReadInt32(82100) Then
                 ColorTheme.Invoke(DatabaseModule.Connection)
             End If
-            ' If Holder50 returns, execution falls through to the second block with storedValue as
+            ' If ProjectErrorClearer returns, execution falls through to the second block with storedValue as
             ' it stood when the error occurred.
-            Holder50.Execute()
+            ProjectErrorClearer.Execute()
         End Try
 
         Try
@@ -153,18 +153,18 @@ Partial Public Class frmMain
                     InstanceHolder001.Invoke(Me, DatabaseModule.SqlText)
                     FareHolder.Invoke(Me, GetString(152715))
                 End If
-                ' Uses Holder0172 with a single string, unlike the paired SlotHolder135 checks
+                ' Uses TableExistenceChecker with a single string, unlike the paired SlotHolder135 checks
                 ' around it.
-                If If(Holder0172.Invoke(Me, GetString(152796)), 1, 0) = ReadInt32(82192) Then
+                If If(TableExistenceChecker.Invoke(Me, GetString(152796)), 1, 0) = ReadInt32(82192) Then
                     TableHolder.Invoke(Me)
                 End If
                 ' The sheet form is passed to MeterHolder only after CounterSheets runs.
-                ' SelfHolder089 follows it here, just as it follows the finish form at the end of
+                ' PendingEventsProcessor follows it here, just as it follows the finish form at the end of
                 ' the branch.
-                If If(Holder0172.Invoke(Me, GetString(152817)), 1, 0) = ReadInt32(82196) Then
+                If If(TableExistenceChecker.Invoke(Me, GetString(152817)), 1, 0) = ReadInt32(82196) Then
                     CounterSheets.Invoke(Me)
                     MeterHolder.Invoke(ReportContext.ActiveDocument.SheetForm)
-                    SelfHolder089.Execute()
+                    PendingEventsProcessor.Execute()
                 End If
                 If If(SlotHolder135.Invoke(Me, GetString(152796), GetString(87936)), 1, 0) = ReadInt32(82200) Then
                     DatabaseModule.SqlText = GetString(152850)
@@ -727,7 +727,7 @@ Partial Public Class frmMain
                 ' the finish form is shown.
                 FormCloser.Invoke(ReportContext.ActiveDocument.StatusForm)
                 MeterHolder.Invoke(ReportContext.ActiveDocument.FinishForm)
-                SelfHolder089.Execute()
+                PendingEventsProcessor.Execute()
             Else
                 SettingsStore.WriteValue(_productCode, GetString(149375), GetString(175937))
                 ' Same as the last step of the upgrade branch, compared against its own constant.
@@ -740,11 +740,11 @@ Partial Public Class frmMain
                 End If
             End If
         Catch ex As Exception
-            ' The message text comes from SharedHolder068 through SlotHolder146, whereas the first
+            ' The message text comes from ErrObjectGetter through ErrorDescriptionReader, whereas the first
             ' catch builds it from the caught exception.
-            SelfHolder112.Execute(SlotHolder146.Invoke(SharedHolder068.Execute()), GetString(3688), CType(ReadInt32(82620), MessageBoxButtons), CType(ReadInt32(82624), MessageBoxIcon))
-            ' Both error paths end with Holder50.Execute.
-            Holder50.Execute()
+            MessageBoxPrompter.Invoke(ErrorDescriptionReader.Invoke(ErrObjectGetter.Execute()), GetString(3688), CType(ReadInt32(82620), MessageBoxButtons), CType(ReadInt32(82624), MessageBoxIcon))
+            ' Both error paths end with ProjectErrorClearer.Execute.
+            ProjectErrorClearer.Execute()
         End Try
     End Sub
 #End Region

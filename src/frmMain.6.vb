@@ -45,7 +45,7 @@ Partial Public Class frmMain
         ' before ApplyThemeSettings uses it and is written to settings only after the theme is
         ' applied.
         _themeIndex = CByte(ResourceReader.ReadInt32(82996))
-        ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83000), eStyle))
+        ApplyThemeSettings(_themeIndex, WhiteColorGetter.Invoke(), WhiteColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83000), eStyle))
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
@@ -71,7 +71,7 @@ Partial Public Class frmMain
 
     Private Sub ApplyStyleVariant5(sender As Object, e As System.EventArgs) Handles itemMobile2014.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83028))
-        ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83032), eStyle))
+        ApplyThemeSettings(_themeIndex, WhiteColorGetter.Invoke(), WhiteColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83032), eStyle))
         DocumentNumbering.Invoke(Me.statusBar, GiftWrapOptions.Invoke())
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
@@ -84,7 +84,7 @@ Partial Public Class frmMain
 
     Private Sub ApplyStyleVariant7(sender As Object, e As System.EventArgs) Handles itemOffice2010Black.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83044))
-        ApplyThemeSettings(_themeIndex, InstanceHolder110.Invoke(), InstanceHolder110.Invoke(), CType(ResourceReader.ReadInt32(83048), eStyle))
+        ApplyThemeSettings(_themeIndex, WhiteColorGetter.Invoke(), WhiteColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83048), eStyle))
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
@@ -144,14 +144,14 @@ Partial Public Class frmMain
             frmDetail = My.Forms.frmQuotationDetail
             Dim blnFocused As Boolean = frmDetail.Focus()
             frmDetail.Dock = CType(ResourceReader.ReadInt32(83112), DockStyle)
-            frmDetail = QuotationDetailFormHolder067.QuotationDetailForm
+            frmDetail = QuotationDetailFormHolder.QuotationDetailForm
         Else
             blnOpen = Application.OpenForms.OfType(Of frmQuotationMain)().Any()
             If blnOpen Then
                 frmQuotation = My.Forms.frmQuotationMain
                 Dim blnFocused As Boolean = frmQuotation.Focus()
                 frmQuotation.Dock = CType(ResourceReader.ReadInt32(83116), DockStyle)
-                frmQuotation = QuotationMainFormHolder047.QuotationMainForm
+                frmQuotation = QuotationMainFormHolder.QuotationMainForm
             Else
                 ' Only here is a window shown. The My.Forms default instance is created on first
                 ' access, so it needs its MDI parent and dock set before Show.
@@ -159,7 +159,7 @@ Partial Public Class frmMain
                 frmNewQuotation.MdiParent = Me
                 frmNewQuotation.Dock = CType(ResourceReader.ReadInt32(83120), DockStyle)
                 frmNewQuotation.Show()
-                frmNewQuotation = QuotationMainFormHolder047.QuotationMainForm
+                frmNewQuotation = QuotationMainFormHolder.QuotationMainForm
             End If
         End If
     End Sub

@@ -38,9 +38,9 @@ Partial Public Class frmManageDetail
          ' the button's size and then its position, so each fill must come right before the call
          ' that reads it.
          GoodsReceiptHolder.Evaluate(location, ResourceReader.ReadInt32(84792), ResourceReader.ReadInt32(84796))
-         SalesHolder.Apply(btnSelect, Holder13.Evaluate(location))
+         SalesHolder.Apply(btnSelect, PointToSizeConverter.Evaluate(location))
          GoodsReceiptHolder.Evaluate(location, ResourceReader.ReadInt32(84800), ResourceReader.ReadInt32(84804))
-         InstanceHolder031.Apply(btnSelect, location)
+         ControlLocationSetter.Invoke(btnSelect, location)
       ElseIf SlotHolder106.Evaluate(caption, StringTable2.GetString(24949), ResourceReader.ReadInt32(84808) <> 0) = ResourceReader.ReadInt32(84812) Then
          FormNameSetter.Apply(Me, StringTable2.GetString(179396))
       ElseIf SlotHolder106.Evaluate(caption, StringTable2.GetString(179433), ResourceReader.ReadInt32(84816) <> 0) = ResourceReader.ReadInt32(84820) Then
@@ -61,28 +61,28 @@ Partial Public Class frmManageDetail
       Dim grid As DataGridView = dgvDetailVoucher
 
       LedgerPosting.Apply(grid, ResourceReader.ReadInt32(84832) <> 0)
-      Holder024.Apply(grid, ResourceReader.ReadInt32(84836) <> 0)
-      ProtectedSelfHolder144.Apply(grid, ResourceReader.ReadInt32(84840) <> 0)
+      AllowUserToDeleteRowsSetter.Invoke(grid, ResourceReader.ReadInt32(84836) <> 0)
+      AllowUserToResizeRowsSetter.Invoke(grid, ResourceReader.ReadInt32(84840) <> 0)
       YellowthroatHolder.Apply(grid, ResourceReader.ReadInt32(84844) <> 0)
-      Holder0342.Apply(grid, ResourceReader.ReadInt32(84848) <> 0)
-      InstanceHolder019.Apply(grid, CType(ResourceReader.ReadInt32(84852), DataGridViewSelectionMode))
+      DataGridViewMultiSelectSetter.Invoke(grid, ResourceReader.ReadInt32(84848) <> 0)
+      GridSelectionModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(84852), DataGridViewSelectionMode))
       DrumHolder.Apply(grid, ResourceReader.ReadInt32(84856) <> 0)
-      InstanceHolder006.Apply(grid, SharedHolder015.Evaluate(StringTable2.GetString(538), ResourceReader.ReadSingle(84860)))
-      AgingHolder.Apply(Holder0942.Apply(grid), ResourceReader.ReadInt32(84864))
-      SlotHolder110.Apply(Holder0942.Apply(grid), ResourceReader.ReadInt32(84868))
-      ProtectedSelfHolder119.Apply(grid, ResourceReader.ReadInt32(84872))
+      GridFontSetter.Invoke(grid, SharedHolder015.Evaluate(StringTable2.GetString(538), ResourceReader.ReadSingle(84860)))
+      AgingHolder.Apply(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(84864))
+      RowMinimumHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(84868))
+      ColumnHeadersHeightSetter.Invoke(grid, ResourceReader.ReadInt32(84872))
       SummaryPanel.Apply(ShipmentHolder.Apply(grid), MapleHolder.Evaluate())
-      SlotHolder061.Apply(grid, ResourceReader.ReadInt32(84876) <> 0)
-      Holder20.Apply(dgvDetailVoucher, CType(ResourceReader.ReadInt32(84880), DataGridViewAutoSizeColumnsMode))
+      RowHeadersVisibleSetter.Invoke(grid, ResourceReader.ReadInt32(84876) <> 0)
+      AutoSizeColumnsModeSetter.Invoke(dgvDetailVoucher, CType(ResourceReader.ReadInt32(84880), DataGridViewAutoSizeColumnsMode))
 
       Dim cellStyle As DataGridViewCellStyle = ShiftReports.Apply(grid)
-      SummaryPanel.Apply(cellStyle, SlotHolder108.Evaluate())
-      ShippingRates.Apply(cellStyle, InstanceHolder110.Evaluate())
-      OnyxHolder.Apply(cellStyle, SelfHolder046.Evaluate(FontGetter.Apply(dgvDetailVoucher), CType(ResourceReader.ReadInt32(84884), System.Drawing.FontStyle)))
+      SummaryPanel.Apply(cellStyle, HighlightColorGetter.Create())
+      ShippingRates.Apply(cellStyle, WhiteColorGetter.Invoke())
+      OnyxHolder.Apply(cellStyle, StyledFontFactory.Evaluate(FontGetter.Apply(dgvDetailVoucher), CType(ResourceReader.ReadInt32(84884), System.Drawing.FontStyle)))
       cellStyle = CellStyleHolder.CellStyle
 
       IbexHolder.Apply(grid, CType(ResourceReader.ReadInt32(84888), DataGridViewColumnHeadersHeightSizeMode))
-      grid = GridHolder2.Value
+      grid = SharedDataGridViewHolder.Value
 
    End Sub
 

@@ -11,13 +11,13 @@ Partial Public Class frmPrintSlip
     Private Sub BuildSlipReport()
         Dim defaultsTable, slipTable As DataTable
         Dim condition As Boolean = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(87052)
-        ' Holder081 runs only when the value read through YewHolder equals the stored number. It
+        ' ConnectionOpener runs only when the value read through YewHolder equals the stored number. It
         ' runs before the query below is built on the same connection.
-        If condition Then Holder081.Invoke(DatabaseModule.Connection)
+        If condition Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         DatabaseModule.SqlText = StringTable2.GetString(195474)
-        DatabaseModule.Adapter = SharedHolder082.InvokeStatic(DatabaseModule.SqlText, DatabaseModule.Connection)
-        DatabaseModule.DataSet = SelfHolder017.InvokeStatic()
-        Dim rowCount As Integer = InstanceHolder002.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
+        DatabaseModule.Adapter = DataAdapterFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.DataSet = DataSetFactory.Invoke()
+        Dim rowCount As Integer = DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
         ' The result of the connection check is no longer needed, so the variable is reused for
         ' the quiet-mode flag.
         condition = AppFlags.IsQuietMode
@@ -32,7 +32,7 @@ Partial Public Class frmPrintSlip
             ' Quiet mode takes its table from the DataSet by a different stored index than the
             ' slip branch does. The field names for settings 03 to 11, 16 and 17 match the slip
             ' branch, so renaming one means changing both.
-            defaultsTable = WarehouseHolder.Invoke(ProtectedSelfHolder073.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(87056))
+            defaultsTable = WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(87056))
             ' Each setting here uses its own stored number and a field name. A missing entry would
             ' fail on that setting's line, after the settings above it are already set.
             RecordStore.Defaults.SlipSetting03 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87060)), StringTable2.GetString(53461)))
@@ -44,14 +44,14 @@ Partial Public Class frmPrintSlip
             ' Settings 09, 16 and 17 pass through an extra call before they are stored, unlike the
             ' others. Both branches wrap them the same way, so a change to one branch's wrapping
             ' must be made in the other too.
-            RecordStore.Defaults.SlipSetting09 = SlotHolder037.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87084)), StringTable2.GetString(53419))))
+            RecordStore.Defaults.SlipSetting09 = ByteParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87084)), StringTable2.GetString(53419))))
             RecordStore.Defaults.SlipSetting10 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87088)), StringTable2.GetString(53371)))
             RecordStore.Defaults.SlipSetting11 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87092)), StringTable2.GetString(10821)))
-            RecordStore.Defaults.SlipSetting16 = Holder0802.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87096)), StringTable2.GetString(195359))))
-            RecordStore.Defaults.SlipSetting17 = Holder48.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87100)), StringTable2.GetString(195386))))
+            RecordStore.Defaults.SlipSetting16 = TextToBooleanConverter.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87096)), StringTable2.GetString(195359))))
+            RecordStore.Defaults.SlipSetting17 = TextToIntegerConverter.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87100)), StringTable2.GetString(195386))))
             defaultsTable = DataTableHolder.Value
         Else
-            slipTable = WarehouseHolder.Invoke(ProtectedSelfHolder073.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(87104))
+            slipTable = WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(87104))
             RecordStore.Defaults.SlipSetting01 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87108)), StringTable2.GetString(53396)))
             RecordStore.Defaults.SlipSetting02 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87112)), StringTable2.GetString(53434)))
             RecordStore.Defaults.SlipSetting03 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87116)), StringTable2.GetString(53461)))
@@ -60,21 +60,21 @@ Partial Public Class frmPrintSlip
             RecordStore.Defaults.SlipSetting06 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87128)), StringTable2.GetString(53573)))
             RecordStore.Defaults.SlipSetting07 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87132)), StringTable2.GetString(53590)))
             RecordStore.Defaults.SlipSetting08 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87136)), StringTable2.GetString(53609)))
-            RecordStore.Defaults.SlipSetting09 = SlotHolder037.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87140)), StringTable2.GetString(53419))))
+            RecordStore.Defaults.SlipSetting09 = ByteParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87140)), StringTable2.GetString(53419))))
             RecordStore.Defaults.SlipSetting10 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87144)), StringTable2.GetString(53371)))
             RecordStore.Defaults.SlipSetting11 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87148)), StringTable2.GetString(10821)))
             RecordStore.Defaults.SlipSetting12 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87152)), StringTable2.GetString(113467)))
             RecordStore.Defaults.SlipSetting13 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87156)), StringTable2.GetString(195405)))
             RecordStore.Defaults.SlipSetting14 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87160)), StringTable2.GetString(195428)))
             RecordStore.Defaults.SlipSetting15 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87164)), StringTable2.GetString(195451)))
-            RecordStore.Defaults.SlipSetting16 = Holder0802.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87168)), StringTable2.GetString(195359))))
-            RecordStore.Defaults.SlipSetting17 = Holder48.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87172)), StringTable2.GetString(195386))))
+            RecordStore.Defaults.SlipSetting16 = TextToBooleanConverter.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87168)), StringTable2.GetString(195359))))
+            RecordStore.Defaults.SlipSetting17 = TextToIntegerConverter.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87172)), StringTable2.GetString(195386))))
             slipTable = DataTableHolder.Value
         End If
         ' These calls take the DataSet and the Adapter only after every setting has been read from
         ' them, so they must stay after both branches.
-        InstanceHolder062.Invoke(DatabaseModule.DataSet)
-        SlotHolder062.Invoke(DatabaseModule.Adapter)
+        ResourceDisposer.Invoke(DatabaseModule.DataSet)
+        ObjectDisposer.Invoke(DatabaseModule.Adapter)
     End Sub
 
 End Class

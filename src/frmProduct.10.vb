@@ -7,7 +7,7 @@ Partial Public Class frmProduct
         Dim queryParts As String()
 
         If _isEditing Then
-            _productId = Holder077.Invoke(_database, StringTable2.GetString(129313))
+            _productId = NewPrimaryKeyGetter.Invoke(_database, StringTable2.GetString(129313))
             queryParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(90760))
 
             queryParts(ResourceReader.ReadInt32(90764)) = StringTable2.GetString(129428)
@@ -29,11 +29,11 @@ Partial Public Class frmProduct
             queryParts(ResourceReader.ReadInt32(90828)) = StringTable2.GetString(22676)
             queryParts(ResourceReader.ReadInt32(90832)) = SelfHolder007.Execute(TabController.Invoke(_comboBoxData, cmbUnit, StringTable2.GetString(200395), StringTable2.GetString(183478), StringTable2.GetString(183451)))
             queryParts(ResourceReader.ReadInt32(90836)) = StringTable2.GetString(201173)
-            queryParts(ResourceReader.ReadInt32(90840)) = SharedHolder029.Execute(WalnutHolder.Execute(), StringTable2.GetString(22572))
+            queryParts(ResourceReader.ReadInt32(90840)) = DateFormatter.Invoke(WalnutHolder.Execute(), StringTable2.GetString(22572))
             queryParts(ResourceReader.ReadInt32(90844)) = StringTable2.GetString(22676)
             queryParts(ResourceReader.ReadInt32(90848)) = SelfHolder007.Execute(RecordStore.Flags.Active)
             queryParts(ResourceReader.ReadInt32(90852)) = StringTable2.GetString(22676)
-            queryParts(ResourceReader.ReadInt32(90856)) = SharedHolder029.Execute(WalnutHolder.Execute(), StringTable2.GetString(22572))
+            queryParts(ResourceReader.ReadInt32(90856)) = DateFormatter.Invoke(WalnutHolder.Execute(), StringTable2.GetString(22572))
             queryParts(ResourceReader.ReadInt32(90860)) = StringTable2.GetString(22544)
             queryParts(ResourceReader.ReadInt32(90864)) = SelfHolder007.Execute(RecordStore.Flags.Active)
             queryParts(ResourceReader.ReadInt32(90868)) = StringTable2.GetString(21394)
@@ -59,7 +59,7 @@ Partial Public Class frmProduct
             queryParts(ResourceReader.ReadInt32(90932)) = StringTable2.GetString(201509)
             queryParts(ResourceReader.ReadInt32(90936)) = SelfHolder007.Execute(TabController.Invoke(_comboBoxData, cmbUnit, StringTable2.GetString(200395), StringTable2.GetString(183478), StringTable2.GetString(183451)))
             queryParts(ResourceReader.ReadInt32(90940)) = StringTable2.GetString(201548)
-            queryParts(ResourceReader.ReadInt32(90944)) = SharedHolder029.Execute(WalnutHolder.Execute(), StringTable2.GetString(22572))
+            queryParts(ResourceReader.ReadInt32(90944)) = DateFormatter.Invoke(WalnutHolder.Execute(), StringTable2.GetString(22572))
             queryParts(ResourceReader.ReadInt32(90948)) = StringTable2.GetString(61368)
             queryParts(ResourceReader.ReadInt32(90952)) = SelfHolder007.Execute(RecordStore.Flags.Active)
             queryParts(ResourceReader.ReadInt32(90956)) = StringTable2.GetString(24358)
@@ -78,7 +78,7 @@ Partial Public Class frmProduct
         Holder029.Invoke(btnSave, ResourceReader.ReadInt32(90972) <> 0)
         SetControlsEnabled(ResourceReader.ReadInt32(90976) <> 0)
         Holder029.Invoke(btnEdit, ResourceReader.ReadInt32(90980) <> 0)
-        SlotHolder052.Invoke(btnEdit, ResourceReader.ReadInt32(90984) <> 0)
+        ControlVisibilitySetter.Invoke(btnEdit, ResourceReader.ReadInt32(90984) <> 0)
         Holder029.Invoke(btnDelete, ResourceReader.ReadInt32(90988) <> 0)
     End Sub
 

@@ -75,7 +75,7 @@ Partial Public Class frmProduct
         ColorAllLabels(Me)
     End Sub
     Private Sub OnProductFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        Global.Support.SlotHolder062.Attach(Me)
+        Global.Support.ObjectDisposer.Invoke(Me)
         Global.Support.XericHolder.Invoke(Me)
     End Sub
 End Class

@@ -20,54 +20,54 @@ Partial Public Class frmQuotationDetail
             Case 1, 2
                 ' If either of the two cell checks holds, two cells of the edited row are reset to
                 ' fixed values before any amount is worked out.
-                firstCheck = Holder03.Invoke(Holder30.Invoke(BoolOrOperator.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100640))), ResourceReader.ReadInt32(100644), ResourceReader.ReadInt32(100648) <> 0), BoolOrOperator.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100652))), ResourceReader.ReadInt32(100656), ResourceReader.ReadInt32(100660) <> 0)))
+                firstCheck = ObjectToBooleanConverter.Invoke(LateBoundOrOperator.Invoke(BoolOrOperator.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100640))), ResourceReader.ReadInt32(100644), ResourceReader.ReadInt32(100648) <> 0), BoolOrOperator.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100652))), ResourceReader.ReadInt32(100656), ResourceReader.ReadInt32(100660) <> 0)))
                 If firstCheck Then
-                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100664)), ResourceReader.ReadDouble(100668))
-                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100676)), ResourceReader.ReadDouble(100680))
+                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100664)), ResourceReader.ReadDouble(100668))
+                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100676)), ResourceReader.ReadDouble(100680))
                 End If
                 ' This reset only happens on the flat discount path. On the percentage path this
                 ' cell keeps its value.
-                firstCheck = BatchHolder2.Invoke(chkFlatDiscount)
+                firstCheck = CheckedStateReader.Invoke(chkFlatDiscount)
                 If firstCheck Then
-                    secondCheck = BatchNumbers.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100688))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100692)))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100696))), ResourceReader.ReadInt32(100700) <> 0)
-                    If secondCheck Then ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100704)), ResourceReader.ReadDouble(100708))
+                    secondCheck = BatchNumbers.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100688))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100692)))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100696))), ResourceReader.ReadInt32(100700) <> 0)
+                    If secondCheck Then CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100704)), ResourceReader.ReadDouble(100708))
                 End If
-                grossAmount = SharedHolder124.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100716))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100720)))))
+                grossAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100716))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100720)))))
                 ' chkFlatDiscount is read again here rather than reusing the earlier result. Its
                 ' state at this point decides whether the flat or the percentage branch writes the
                 ' line amount.
-                secondCheck = BatchHolder2.Invoke(chkFlatDiscount)
+                secondCheck = CheckedStateReader.Invoke(chkFlatDiscount)
                 If secondCheck Then
                     ' Flat path: the line cell is derived from the gross amount and the row's
                     ' discount cell.
-                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100724)), BudgetHolder2.Invoke(grossAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100728)))))
+                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100724)), ValueSubtractor.Invoke(grossAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100728)))))
                 Else
                     ' Percentage path: the discount comes from the gross amount and the row's
                     ' discount cell, is scaled by a run-time constant, and is subtracted from
                     ' gross.
-                    discountAmount = SharedHolder124.Invoke(SelfHolder077.Invoke(StockTransfers.Invoke(grossAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100732)))), ResourceReader.ReadInt32(100736)))
-                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100740)), grossAmount - discountAmount)
+                    discountAmount = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(StockTransfers.Invoke(grossAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100732)))), ResourceReader.ReadInt32(100736)))
+                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100740)), grossAmount - discountAmount)
                 End If
                 ' Totals are refreshed only after the line cell is written, so they include the
                 ' new line value.
                 Call CalculateTotals()
             Case 3
                 ' This column changes only a cell of its own row and does not refresh the totals.
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100744)), PolicyHolder.Invoke(SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100748)))), StringTable2.GetString(232), ""))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100744)), PolicyHolder.Invoke(SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100748)))), StringTable2.GetString(232), ""))
             Case 4
-                rowAmount = SharedHolder124.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100752))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100756)))))
+                rowAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100752))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100756)))))
                 ' A cell is reset only when a row cell and rowAmount pass this check. The line
                 ' cell below is written from rowAmount either way.
-                secondCheck = SharedHolder061.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100760))), rowAmount, ResourceReader.ReadInt32(100764) <> 0)
-                If secondCheck Then ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100768)), ResourceReader.ReadDouble(100772))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100780)), BudgetHolder2.Invoke(rowAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100784)))))
+                secondCheck = GreaterThanComparer.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100760))), rowAmount, ResourceReader.ReadInt32(100764) <> 0)
+                If secondCheck Then CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100768)), ResourceReader.ReadDouble(100772))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100780)), ValueSubtractor.Invoke(rowAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100784)))))
                 Call CalculateTotals()
             Case 5
                 ' This uses the same subtract-the-percentage step as the percentage path above,
                 ' applied to this column's cells.
-                lineAmount = SharedHolder124.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100788))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100792)))))
-                lineDiscount = SharedHolder124.Invoke(SelfHolder077.Invoke(StockTransfers.Invoke(lineAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100796)))), ResourceReader.ReadInt32(100800)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), FilterHolder2.Invoke(e))), ResourceReader.ReadInt32(100804)), lineAmount - lineDiscount)
+                lineAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100788))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100792)))))
+                lineDiscount = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(StockTransfers.Invoke(lineAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100796)))), ResourceReader.ReadInt32(100800)))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100804)), lineAmount - lineDiscount)
                 Call CalculateTotals()
         End Select
     End Sub
@@ -81,9 +81,9 @@ Partial Public Class frmQuotationDetail
             Case 0
                 ' Both the save and the code check take a value looked up in the grid by the
                 ' clicked column index.
-                Me.ConfirmAndSaveQuotation(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(grdQuotationDetail), LineItemHolder.Invoke(e))))
+                Me.ConfirmAndSaveQuotation(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(EquipmentHolder.Invoke(grdQuotationDetail), LineItemHolder.Invoke(e))))
             Case 1
-                Me.ValidateCode(InstanceHolder129.Invoke(Holder42.Invoke(EquipmentHolder.Invoke(grdQuotationDetail), LineItemHolder.Invoke(e))))
+                Me.ValidateCode(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(EquipmentHolder.Invoke(grdQuotationDetail), LineItemHolder.Invoke(e))))
                 Holder043.Invoke(txtItemCode)
             Case 6
                 ' The caption is set before the report call, so it is in place by the time the

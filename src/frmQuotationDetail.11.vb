@@ -5,7 +5,7 @@ Partial Public Class frmQuotationDetail
 
     Private Sub ValidateCode(ByVal code As String)
         If SlotHolder106.Run(code, StringTable2.GetString(9452), ResourceReader.ReadInt32(100812) <> 0) = ResourceReader.ReadInt32(100816) Then
-            LedgerEntryHolder.Invoke(Holder41.Invoke(ctrlCodeDetail), InstanceHolder067.Invoke(ctrlCodeDetail))
+            LedgerEntryHolder.Invoke(Holder41.Invoke(ctrlCodeDetail), CurrentRowReader.Invoke(ctrlCodeDetail))
             ' Totals are recalculated only after the code detail is applied, so they include it.
             CalculateTotals()
         End If
@@ -35,7 +35,7 @@ Partial Public Class frmQuotationDetail
         ' cleared first to keep a stale value from being loaded when nothing is chosen.
         DatabaseModule.UserName = ""
         AppFlags.IsAddRequest = ResourceReader.ReadInt32(100836) <> 0
-        Dim m_frmCustomer As frmCustomer = SharedHolder132.Run()
+        Dim m_frmCustomer As frmCustomer = CustomerWindowFactory.Invoke()
         Dim result As DialogResult = MeterHolder.Invoke(m_frmCustomer)
         If (EmptyStringCheck.Run(DatabaseModule.UserName) > ResourceReader.ReadInt32(100840)) Or (If(SlotHolder106.Run(SelfHolder042.Run(DatabaseModule.UserName), "", ResourceReader.ReadInt32(100844) <> 0) = ResourceReader.ReadInt32(100848), 1, 0) = ResourceReader.ReadInt32(100852)) Then
             PopulateQuotationDetail(DatabaseModule.UserName)

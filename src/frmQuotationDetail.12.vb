@@ -18,14 +18,14 @@ Partial Public Class frmQuotationDetail
 
         ' These calls run before the query, so when no row matches pCode the loop never runs and
         ' the fields keep whatever state these calls leave.
-        Holder114.Invoke(cboLookup)
+        TextResetter.Invoke(cboLookup)
         ValueAssigner.Invoke(cboLookup, "")
-        Holder114.Invoke(txtTitle)
-        Holder114.Invoke(txtReference)
-        Holder114.Invoke(txtAddress)
-        Holder114.Invoke(txtDetail1)
-        Holder114.Invoke(txtDetail2)
-        Holder114.Invoke(txtRemark)
+        TextResetter.Invoke(txtTitle)
+        TextResetter.Invoke(txtReference)
+        TextResetter.Invoke(txtAddress)
+        TextResetter.Invoke(txtDetail1)
+        TextResetter.Invoke(txtDetail2)
+        TextResetter.Invoke(txtRemark)
 
         ' Doubling single quotes keeps a code that contains an apostrophe inside its quoted SQL
         ' literal instead of ending the literal early; for example AB'C becomes AB''C.
@@ -40,19 +40,19 @@ Partial Public Class frmQuotationDetail
             Dim aryParts As String()
 
             If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(100856) Then
-                Holder081.Invoke(DatabaseModule.Connection)
+                ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
 
-            Holder49.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
+            CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
             StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
-            oData = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            oData = CommandReaderExecutor.Invoke(DatabaseModule.Command)
 
             ' Each matching row writes the same fields again, so if the code matches more than one
             ' row, the last row read decides what shows.
-            While InstanceHolder109.Invoke(oData)
+            While DataReaderAdvancer.Invoke(oData)
 
                 SlotHolder075.Invoke(cboLookup, SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14163))))
-                ValueAssigner.Invoke(cboLookup, Holder23.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14184)))))
+                ValueAssigner.Invoke(cboLookup, ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14184)))))
                 SlotHolder075.Invoke(txtReference, SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(32563))))
 
                 ' The title takes one of three shapes. When this test on column 32635 fails, only
@@ -60,9 +60,9 @@ Partial Public Class frmQuotationDetail
                 ' joined in a five-entry array, with the separator chosen below.
                 If If(SlotHolder106.Execute(SelfHolder042.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(32635)))), "", ResourceReader.ReadInt32(100860) <> 0) = ResourceReader.ReadInt32(100864), 1, 0) = ResourceReader.ReadInt32(100868) Then
                     ' Or evaluates all three checks even when an earlier one matches. A match on
-                    ' either string 87779 or 87804, or a pass from Holder0802 on column 53558,
+                    ' either string 87779 or 87804, or a pass from TextToBooleanConverter on column 53558,
                     ' gives separator 344; anything else gives 87827.
-                    If SlotHolder106.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(32635))), StringTable2.GetString(87779), ResourceReader.ReadInt32(100872) <> 0) = ResourceReader.ReadInt32(100876) Or SlotHolder106.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(32635))), StringTable2.GetString(87804), ResourceReader.ReadInt32(100880) <> 0) = ResourceReader.ReadInt32(100884) Or Holder0802.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(53558)))) Then
+                    If SlotHolder106.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(32635))), StringTable2.GetString(87779), ResourceReader.ReadInt32(100872) <> 0) = ResourceReader.ReadInt32(100876) Or SlotHolder106.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(32635))), StringTable2.GetString(87804), ResourceReader.ReadInt32(100880) <> 0) = ResourceReader.ReadInt32(100884) Or TextToBooleanConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(53558)))) Then
                         ' The two five-entry arrays differ only in the separator entry; the first
                         ' entry stays empty and the last is text 24774.
                         aryParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(100888))
@@ -97,7 +97,7 @@ Partial Public Class frmQuotationDetail
                 ' Only when this test on the lookup value's column passes is txtAddress written;
                 ' otherwise this row leaves the address field as it was before the loop.
                 If If(RowanHolder.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14184)))) = ResourceReader.ReadDouble(100936), 1, 0) = ResourceReader.ReadInt32(100944) Then
-                    If If(Holder0802.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(53558)))), 1, 0) = ResourceReader.ReadInt32(100948) Then
+                    If If(TextToBooleanConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(53558)))), 1, 0) = ResourceReader.ReadInt32(100948) Then
                         ' This test picks the separator set. Here sPart1 is followed by text 69574
                         ' before sPart2 and by 69581 before sPart3, while the Else branch uses
                         ' 69591 after sPart1. Whenever sPart4 appears, text 69588 comes before it.
@@ -199,7 +199,7 @@ Partial Public Class frmQuotationDetail
         Finally
             If oData IsNot Nothing Then
                 ReaderCloser.Invoke(oData)
-                SlotHolder062.Invoke(DatabaseModule.Command)
+                ObjectDisposer.Invoke(DatabaseModule.Command)
             End If
         End Try
 

@@ -28,11 +28,11 @@ Partial Public Class frmQuotationDetail
             Support.DepositHolder.Invoke(ctlExtra2, Support.ResourceReader.ReadInt32(103652) <> 0)
             Support.DepositHolder.Invoke(txtField4, Support.ResourceReader.ReadInt32(103656) <> 0)
             Support.DepositHolder.Invoke(txtField5, Support.ResourceReader.ReadInt32(103660) <> 0)
-            Support.SlotHolder109.Invoke(txtField1, Support.InstanceHolder110.Run())
-            Support.SlotHolder109.Invoke(txtField2, Support.InstanceHolder110.Run())
-            Support.SlotHolder109.Invoke(txtField3, Support.InstanceHolder110.Run())
-            Support.SlotHolder109.Invoke(txtField4, Support.InstanceHolder110.Run())
-            Support.SlotHolder109.Invoke(txtField5, Support.InstanceHolder110.Run())
+            Support.BackColorSetter.Invoke(txtField1, Support.WhiteColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtField2, Support.WhiteColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtField3, Support.WhiteColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtField4, Support.WhiteColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtField5, Support.WhiteColorGetter.Invoke())
             Support.EditableFlagSetter.Invoke(txtField1, Support.ResourceReader.ReadInt32(103664) <> 0)
             Support.EditableFlagSetter.Invoke(txtField2, Support.ResourceReader.ReadInt32(103668) <> 0)
             Support.EditableFlagSetter.Invoke(ctlExtra1, Support.ResourceReader.ReadInt32(103672) <> 0)
@@ -44,10 +44,10 @@ Partial Public Class frmQuotationDetail
             ' The three columns are looked up by name through entries 9027, 18436 and 18595.
             ' Each one gets its own flag, so their states can differ from one another and from
             ' the text fields.
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103692) <> 0)
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103696) <> 0)
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103700) <> 0)
-            grid = Support.GridHolder3.Grid
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103692) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103696) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103700) <> 0)
+            grid = Support.DataGridViewXHolder.Grid
             ' Only the ticked branch ends with this call on the first field. Totals are not
             ' recalculated in this branch.
             Support.Holder043.Invoke(txtField1)
@@ -66,11 +66,11 @@ Partial Public Class frmQuotationDetail
             Support.DepositHolder.Invoke(ctlExtra2, Support.ResourceReader.ReadInt32(103720) <> 0)
             Support.DepositHolder.Invoke(txtField4, Support.ResourceReader.ReadInt32(103724) <> 0)
             Support.DepositHolder.Invoke(txtField5, Support.ResourceReader.ReadInt32(103728) <> 0)
-            Support.SlotHolder109.Invoke(txtField1, Support.ParcelHolder.Run())
-            Support.SlotHolder109.Invoke(txtField2, Support.ParcelHolder.Run())
-            Support.SlotHolder109.Invoke(txtField3, Support.ParcelHolder.Run())
-            Support.SlotHolder109.Invoke(txtField4, Support.ParcelHolder.Run())
-            Support.SlotHolder109.Invoke(txtField5, Support.ParcelHolder.Run())
+            Support.BackColorSetter.Invoke(txtField1, Support.ParcelHolder.Run())
+            Support.BackColorSetter.Invoke(txtField2, Support.ParcelHolder.Run())
+            Support.BackColorSetter.Invoke(txtField3, Support.ParcelHolder.Run())
+            Support.BackColorSetter.Invoke(txtField4, Support.ParcelHolder.Run())
+            Support.BackColorSetter.Invoke(txtField5, Support.ParcelHolder.Run())
             Support.EditableFlagSetter.Invoke(txtField1, Support.ResourceReader.ReadInt32(103732) <> 0)
             Support.EditableFlagSetter.Invoke(txtField2, Support.ResourceReader.ReadInt32(103736) <> 0)
             Support.EditableFlagSetter.Invoke(ctlExtra1, Support.ResourceReader.ReadInt32(103740) <> 0)
@@ -79,10 +79,10 @@ Partial Public Class frmQuotationDetail
             Support.EditableFlagSetter.Invoke(txtField4, Support.ResourceReader.ReadInt32(103752) <> 0)
             Support.EditableFlagSetter.Invoke(txtField5, Support.ResourceReader.ReadInt32(103756) <> 0)
             Dim grid As DataGridViewX = dgvItemList
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103760) <> 0)
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103764) <> 0)
-            Support.OpeningBalance.Invoke(Support.InstanceHolder035.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103768) <> 0)
-            grid = Support.GridHolder3.Grid
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103760) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103764) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103768) <> 0)
+            grid = Support.DataGridViewXHolder.Grid
             ' Totals are recalculated last, so they read the amounts only after this branch
             ' has reformatted them.
             CalculateTotals()

@@ -26,7 +26,7 @@ Partial Public Class frmQuotationMain
             Else
                 GridBinder.Invoke(resultGrid, BuildQuotationTable(ConstantTable.ReadInt32(106576) <> 0, ConstantTable.ReadInt32(106580)))
                 ConfigureGridView()
-                Holder122.Invoke(Me)
+                WindowRefresher.Invoke(Me)
             End If
         Catch ex As Exception
             ' The exception text is joined to a fixed message and shown to the user. The handler
@@ -40,10 +40,10 @@ Partial Public Class frmQuotationMain
         Try
             ' The value read from resultGridView is kept in _cachedTotal, and the checks that
             ' follow decide whether the detail opens.
-            _cachedTotal = Holder23.InvokeShared(SelfHolder134.Invoke(CriteriaBuilder.Invoke(resultGridView, ProtectedSelfHolder041.Invoke(resultGridView), CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(205762)))))
+            _cachedTotal = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(resultGridView, FocusedRowHandleReader.Invoke(resultGridView), CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(205762)))))
             ' Or evaluates both sides, so the comparison runs even when the first check already
             ' passes.
-            If Holder011.InvokeShared(_cachedTotal) Or If(_cachedTotal > ConstantTable.ReadInt32(106596), 1, 0) = ConstantTable.ReadInt32(106600) Then
+            If NothingChecker.InvokeShared(_cachedTotal) Or If(_cachedTotal > ConstantTable.ReadInt32(106596), 1, 0) = ConstantTable.ReadInt32(106600) Then
                 Exit Sub
             End If
             ' The view check from the top of the handler is made again after the value has been
@@ -83,7 +83,7 @@ Partial Public Class frmQuotationMain
                 Else
                     GridBinder.Invoke(resultGrid, BuildQuotationTable(ConstantTable.ReadInt32(106676) <> 0, ConstantTable.ReadInt32(106680)))
                     ConfigureGridView()
-                    Holder122.Invoke(Me)
+                    WindowRefresher.Invoke(Me)
                 End If
             Catch ex As Exception
                 Dim result As System.Windows.Forms.DialogResult = RoomHolder.InvokeShared(DayHolder.InvokeShared(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106684), MessageBoxButtons), CType(ConstantTable.ReadInt32(106688), MessageBoxIcon))
@@ -94,7 +94,7 @@ Partial Public Class frmQuotationMain
     Private Sub OnFormKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ConstantTable.ReadInt32(106692) Then
             HandleEmptyClick(sender, e)
-            StockTracker2.Invoke(e, ConstantTable.ReadInt32(106696) <> 0)
+            KeyHandledSetter.Invoke(e, ConstantTable.ReadInt32(106696) <> 0)
         End If
     End Sub
 
@@ -130,16 +130,16 @@ Partial Public Class frmQuotationMain
         ExtraCharges.Invoke(firstOptionItem, ConstantTable.ReadInt32(106732) <> 0)
         ExtraCharges.Invoke(secondOptionItem, ConstantTable.ReadInt32(106736) <> 0)
         ' This is the same column name that the first summary item uses.
-        SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106740))
+        GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106740))
         ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106744) <> 0)
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(resultGridView), CType(ConstantTable.ReadInt32(106748), GroupFooterShowMode))
-        summaryItem = Holder120.InvokeShared()
-        Holder084.Invoke(summaryItem, StringTable2.GetString(121719))
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(resultGridView), CType(ConstantTable.ReadInt32(106748), GroupFooterShowMode))
+        summaryItem = GroupSummaryItemFactory.Invoke()
+        SummaryFieldNameSetter.Invoke(summaryItem, StringTable2.GetString(121719))
         SummaryTypeSetter.Invoke(summaryItem, CType(ConstantTable.ReadInt32(106752), SummaryItemType))
         ScheduleHolder.Invoke(summaryItem, StringTable2.GetString(31885))
         Dim firstIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(resultGridView), summaryItem)
-        footerItem = Holder120.InvokeShared()
-        Holder084.Invoke(footerItem, StringTable2.GetString(27584))
+        footerItem = GroupSummaryItemFactory.Invoke()
+        SummaryFieldNameSetter.Invoke(footerItem, StringTable2.GetString(27584))
         SummaryTypeSetter.Invoke(footerItem, CType(ConstantTable.ReadInt32(106756), SummaryItemType))
         ScheduleHolder.Invoke(footerItem, StringTable2.GetString(31930))
         ' The second item is linked to the column looked up by the same name its field was given

@@ -37,28 +37,28 @@ Partial Public Class frmReceivedDetail
         Dim bytNumber As Byte
         Dim strPrefix, strValue, strYear As String
         Dim dt As DataTable = DataAccess.Invoke(_database, DatabaseModule.SqlText, StringTable2.GetString(53713), StringTable2.GetString(53920), StringTable2.GetString(54113), StringTable2.GetString(54395))
-        strValue = SelfHolder134.Invoke(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119708)), ResourceReader.ReadInt32(119712)))
+        strValue = SelfHolder134.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119708)), ResourceReader.ReadInt32(119712)))
         strPrefix = ""
         Dim intYear As Integer
-        If Holder03.Apply(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119716)), ResourceReader.ReadInt32(119720))) Then strPrefix = StringTable2.GetString(3428)
+        If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119716)), ResourceReader.ReadInt32(119720))) Then strPrefix = StringTable2.GetString(3428)
         strYear = ""
         ' When this flag is false, strYear stays empty and the code starts directly with the
         ' numbered part.
-        If Holder03.Apply(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119724)), ResourceReader.ReadInt32(119728))) Then
-            intYear = Holder48.Apply(Formatter.Apply(SlotHolder026.Apply(WalnutHolder.Apply(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(119732)))
+        If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119724)), ResourceReader.ReadInt32(119728))) Then
+            intYear = TextToIntegerConverter.Invoke(Formatter.Apply(SlotHolder026.Apply(WalnutHolder.Apply(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(119732)))
             ' A year below the threshold is shifted up by a fixed offset before formatting.
             If intYear < ResourceReader.ReadInt32(119736) Then intYear = intYear + ResourceReader.ReadInt32(119740)
             strYear = Formatter.Apply(SelfHolder007.Apply(intYear), ResourceReader.ReadInt32(119744))
         End If
         ' The counter width is a Byte, so a stored value outside 0 to 255 raises OverflowException
         ' here.
-        bytNumber = CByte(Holder23.Apply(SelfHolder134.Invoke(SlotHolder122.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119748)), ResourceReader.ReadInt32(119752)))))
+        bytNumber = CByte(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119748)), ResourceReader.ReadInt32(119752)))))
         DatabaseModule.SqlText = StringTable2.GetString(130364)
         ' The result is the prefix and the year part followed by the database counter, formatted to bytNumber.
-        Return DayHolder.Apply(DayHolder.Apply(strPrefix, strYear), Formatter.Apply(DayHolder.Apply(StringTable2.GetString(19502), SlotHolder009.Apply(SlotHolder084.Invoke(_database, DatabaseModule.SqlText))), bytNumber))
+        Return DayHolder.Apply(DayHolder.Apply(strPrefix, strYear), Formatter.Apply(DayHolder.Apply(StringTable2.GetString(19502), SlotHolder009.Apply(NextAutoIdReader.Invoke(_database, DatabaseModule.SqlText))), bytNumber))
     End Function
     Private Function GetStatusCode() As Byte
-        If BatchHolder2.Invoke(chkTemplate) Then
+        If CheckedStateReader.Invoke(chkTemplate) Then
             Return CByte(ResourceReader.ReadInt32(119756))
         Else
             Return CByte(ResourceReader.ReadInt32(119760))
@@ -66,7 +66,7 @@ Partial Public Class frmReceivedDetail
     End Function
     Private Function ResolveNextId(ByVal id As Integer) As Integer
         ' When this check passes, a fixed value is returned and the database is never queried.
-        If id = DoubleConverter.Apply("") Or SelfHolder141.Apply(id) Then
+        If id = DoubleConverter.Apply("") Or IsNothingChecker.Invoke(id) Then
             Return ResourceReader.ReadInt32(119764)
         Else
             Return CInt(DataQuery.Invoke(_database, StringTable2.GetString(24848)))
@@ -89,28 +89,28 @@ Partial Public Class frmReceivedDetail
     ''' </summary>
     Private Sub OnPaperCheckChanged(sender As Object, e As EventArgs) Handles chkPaper.CheckedChanged
         If BoolConverter.Invoke(chkPaper) Then
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119776) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119776) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119780) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119780) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
 
     Private Sub OnTemplateChanged(sender As Object, e As EventArgs) Handles chkTemplate.CheckedChanged
         ' Both columns are switched together in each branch, so keep the pairs in step.
-        If BatchHolder2.Invoke(chkTemplate) Then
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119784) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119788) <> 0)
+        If CheckedStateReader.Invoke(chkTemplate) Then
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119784) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119788) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119792) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119796) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119792) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119796) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
 
     Private Sub OnDescriptionKeyDown(sender As Object, e As KeyEventArgs) Handles txtDetail.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(119800) Then
-            StockTracker2.Invoke(e, ResourceReader.ReadInt32(119804) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(119804) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
             SwiftHolder.Invoke(e, ResourceReader.ReadInt32(119808) <> 0)
@@ -135,7 +135,7 @@ Partial Public Class frmReceivedDetail
         DatabaseModule.UserName = ""
         ' The mode flag must be set before the form is created.
         AppFlags.SelectMode = ResourceReader.ReadInt32(119820) <> 0
-        Dim frmListAllContacs As frmEmployee = InstanceHolder133.Apply()
+        Dim frmListAllContacs As frmEmployee = EmployeeFormFactory.Apply()
         Dim r As DialogResult = MeterHolder.Invoke(frmListAllContacs)
         If EmptyStringCheck.Apply(DatabaseModule.UserName) > ResourceReader.ReadInt32(119824) Or If(SlotHolder106.Apply(SelfHolder042.Apply(DatabaseModule.UserName), "", ResourceReader.ReadInt32(119828) <> 0) = ResourceReader.ReadInt32(119832), 1, 0) = ResourceReader.ReadInt32(119836) Then
             ' The selection is applied only if one of the two checks on the returned name passes.
@@ -150,7 +150,7 @@ Partial Public Class frmReceivedDetail
     ''' them.
     ''' </summary>
     Private Sub OnKeyPressAmount(sender As Object, e As KeyPressEventArgs) Handles txtReceiveValue.KeyPress
-        If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119840) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119840) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119844) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
@@ -159,7 +159,7 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnKeyPressQuantity(sender As Object, e As KeyPressEventArgs) Handles txtQty.KeyPress
-        If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119852) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119852) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119856) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
@@ -168,7 +168,7 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnKeyPressRate(sender As Object, e As KeyPressEventArgs) Handles txtReceivedRate.KeyPress
-        If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119864) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119864) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119868) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
@@ -177,7 +177,7 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnKeyPressTotal(sender As Object, e As KeyPressEventArgs) Handles txtNetTotal.KeyPress
-        If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119876) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119876) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119880) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
@@ -186,7 +186,7 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnKeyPressTax(sender As Object, e As KeyPressEventArgs) Handles txtVatRate.KeyPress
-        If InstanceHolder036.Apply(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119888) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119888) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(119892) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else

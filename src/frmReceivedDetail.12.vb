@@ -8,23 +8,23 @@ Partial Public Class frmReceivedDetail
     Private Sub OnSaveClicked(sender As Object, e As EventArgs) Handles btnSave.Click
         ' VB's Or does not short-circuit, so all three checks on txtReceivedNo run every time,
         ' even after the first one has already marked it invalid.
-        Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedNo), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or Holder011.Execute(Holder045.Invoke(txtReceivedNo)) Or ReportExporter.Invoke(Holder045.Invoke(txtReceivedNo)) = ResourceReader.ReadInt32(120108)
+        Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedNo), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or NothingChecker.Execute(Holder045.Invoke(txtReceivedNo)) Or ReportExporter.Invoke(Holder045.Invoke(txtReceivedNo)) = ResourceReader.ReadInt32(120108)
         If isInvalid Then
 
-            Dim answer As DialogResult = SelfHolder112.Execute(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
+            Dim answer As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
 
-            LabelPrinter2.Invoke(lblStatus, lblNotSaved)
+            ControlTabSelector.Invoke(lblStatus, lblNotSaved)
         Else
             ' The grid is checked only when the received number passes. A failing number shows its
             ' own message and skips this check.
             isInvalid = KestrelHolder.Invoke(dgvReceivedItems) = ResourceReader.ReadInt32(120120)
             If isInvalid Then
 
-                Dim result As DialogResult = SelfHolder112.Execute(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(120124), MessageBoxButtons), CType(ResourceReader.ReadInt32(120128), MessageBoxIcon))
+                Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(120124), MessageBoxButtons), CType(ResourceReader.ReadInt32(120128), MessageBoxIcon))
                 Dim focused As Boolean = Holder043.Invoke(txtItemSearch)
 
             Else
-                LabelPrinter2.Invoke(lblStatus, lblSaved)
+                ControlTabSelector.Invoke(lblStatus, lblSaved)
 
             End If
         End If
@@ -45,13 +45,13 @@ Partial Public Class frmReceivedDetail
             ' _isEditMode is turned into 1 or 0 and compared with a configured integer, so
             ' changing that value swaps which branch runs.
             If If(_isEditMode, 1, 0) = ResourceReader.ReadInt32(120132) Then
-                ' This branch resets the combo and loads it, then loads it again through Holder14
+                ' This branch resets the combo and loads it, then loads it again through ComboBoxQueryTextSetter
                 ' with a filter built from _lastLoadTicks. The other branch loads once with the
                 ' same three arguments and no filter.
-                InstanceHolder096.Invoke(cmbGodown, String.Empty)
+                ComboBoxTextSetter.Invoke(cmbGodown, String.Empty)
                 ComboBoxLoader.Invoke(_comboBoxData, cmbGodown, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
                 filter = DayHolder.Execute(StringTable2.GetString(240993), SlotHolder009.Execute(_lastLoadTicks))
-                Holder14.Invoke(_comboBoxData, cmbGodown, filter, StringTable2.GetString(14220))
+                ComboBoxQueryTextSetter.Invoke(_comboBoxData, cmbGodown, filter, StringTable2.GetString(14220))
             Else
                 ComboBoxLoader.Invoke(_comboBoxData, cmbGodown, StringTable2.GetString(14205), StringTable2.GetString(14220), StringTable2.GetString(14237))
             End If
@@ -67,19 +67,19 @@ Partial Public Class frmReceivedDetail
     ''' result for that character.
     ''' </summary>
     Private Sub OnKeyPressDigitsOnly(sender As Object, e As KeyPressEventArgs) Handles txtReceivedID.KeyPress
-        If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120136) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120136) Then
             ' SlotHolder130 runs only when the configured character matches. The same pattern
             ' repeats in the other key handlers.
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(120140) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnKeyDownAccept(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120144) Then
-            StockTracker2.Invoke(e, ResourceReader.ReadInt32(120148) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(120148) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -92,17 +92,17 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnKeyPressDecimal(sender As Object, e As KeyPressEventArgs)
-        If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120160) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120160) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(120164) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnKeyDownNext(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120168) Then
-            StockTracker2.Invoke(e, ResourceReader.ReadInt32(120172) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(120172) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -116,7 +116,7 @@ Partial Public Class frmReceivedDetail
     ''' </summary>
     Private Sub OnKeyDownPrevious(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120176) Then
-            StockTracker2.Invoke(e, ResourceReader.ReadInt32(120180) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(120180) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
             SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120184) <> 0)
@@ -141,14 +141,14 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnUpdateRowState(sender As Object, e As EventArgs) Handles dgvData.SelectionChanged
-        If BatchHolder2.Invoke(chkShowDetails) Then
+        If CheckedStateReader.Invoke(chkShowDetails) Then
             ' Each branch sets both columns from its own configured values. Totals are recomputed
             ' afterwards whichever branch ran.
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120212) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120216) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120212) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120216) <> 0)
         Else
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120220) <> 0)
-            MilestoneHolder.Invoke(InstanceHolder035.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120224) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120220) <> 0)
+            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120224) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
@@ -158,22 +158,22 @@ Partial Public Class frmReceivedDetail
 #Region "Item Search Events"
 
     Private Sub OnAutoCompleteSetup(sender As Object, e As EventArgs) Handles chkItemNameSearch.CheckedChanged
-        ' Holder114 runs before the mode, source and list are set, in both branches.
-        Holder114.Invoke(txtItemSearch)
+        ' TextResetter runs before the mode, source and list are set, in both branches.
+        TextResetter.Invoke(txtItemSearch)
         ' The two branches differ only in the mode and source values. Each one fills a collection
         ' before assigning it to txtItemSearch.
         If BoolConverter.Invoke(chkItemNameSearch) Then
-            InstanceHolder059.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120228), AutoCompleteMode))
-            QuoteHolder2.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120232), AutoCompleteSource))
-            Dim items As AutoCompleteStringCollection = SelfHolder126.Execute()
+            AutoCompleteModeSetter.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120228), AutoCompleteMode))
+            TextBoxAutoCompleteSourceSetter.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120232), AutoCompleteSource))
+            Dim items As AutoCompleteStringCollection = AutoCompleteListFactory.Execute()
             LoadAutoCompleteItems(items)
-            InstanceHolder124.Invoke(txtItemSearch, items)
+            AutoCompleteSourceSetter.Invoke(txtItemSearch, items)
         Else
-            InstanceHolder059.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120236), AutoCompleteMode))
-            QuoteHolder2.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120240), AutoCompleteSource))
-            Dim items As AutoCompleteStringCollection = SelfHolder126.Execute()
+            AutoCompleteModeSetter.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120236), AutoCompleteMode))
+            TextBoxAutoCompleteSourceSetter.Invoke(txtItemSearch, CType(ResourceReader.ReadInt32(120240), AutoCompleteSource))
+            Dim items As AutoCompleteStringCollection = AutoCompleteListFactory.Execute()
             LoadAutoCompleteItems(items)
-            InstanceHolder124.Invoke(txtItemSearch, items)
+            AutoCompleteSourceSetter.Invoke(txtItemSearch, items)
         End If
         Dim focused As Boolean = Holder043.Invoke(txtItemSearch)
     End Sub
@@ -229,11 +229,11 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnKeyPressPositiveInteger(sender As Object, e As KeyPressEventArgs)
-        If InstanceHolder036.Execute(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120292) Then
+        If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120292) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(120296) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(InstanceHolder036.Execute(InstanceHolder023.Invoke(e))))
+            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 

@@ -19,14 +19,14 @@ Partial Public Class frmReceivedDetail
             DatabaseModule.SqlText = InstanceHolder095.Call(StringTable2.GetString(123701), filter, StringTable2.GetString(10035))
         End If
         cond = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(117220)
-        If cond Then Holder081.Invoke(DatabaseModule.Connection)
+        If cond Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         cmd = PlanHolder.Call()
-        Holder49.Invoke(cmd, DatabaseModule.Connection)
+        CommandConnectionSetter.Invoke(cmd, DatabaseModule.Connection)
         StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
-        DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+        DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmd)
         Try
         newRowIndex = KestrelHolder.GetLimit(dgvReceived)
-        InstanceHolder109.Invoke(DatabaseModule.Reader)
+        DataReaderAdvancer.Invoke(DatabaseModule.Reader)
         cond = RavenHolder.Invoke(DatabaseModule.Reader)
         If cond Then
             found = ResourceReader.ReadInt32(117224) <> 0
@@ -37,19 +37,19 @@ Partial Public Class frmReceivedDetail
                                        SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))),
                                        ResourceReader.ReadInt32(117240) <> 0)
                 If cond Then
-                    ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117244)),
-                                                  SlotHolder026.Call(SharedHolder124.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117248)))) + ResourceReader.ReadDouble(117252),
+                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117244)),
+                                                  SlotHolder026.Call(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117248)))) + ResourceReader.ReadDouble(117252),
                                                                      StringTable2.GetString(10638)))
-                    amount = SharedHolder124.Call(StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117260))),
+                    amount = ObjectToDoubleConverter.Invoke(StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117260))),
                                                                       CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117264)))))
-                    cond = BatchHolder2.Invoke(chkMode)
+                    cond = CheckedStateReader.Invoke(chkMode)
                     If cond Then
-                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117268)),
-                                                      BudgetHolder2.Call(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117272)))))
+                        CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117268)),
+                                                      ValueSubtractor.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117272)))))
                     Else
-                        remaining = SharedHolder124.Call(SelfHolder077.Call(StockTransfers.Call(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117276)))),
+                        remaining = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(StockTransfers.Call(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117276)))),
                                                                             ResourceReader.ReadInt32(117280)))
-                        ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117284)), amount - remaining)
+                        CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117284)), amount - remaining)
                     End If
                     CalculateReceivedTotals()
                     found = ResourceReader.ReadInt32(117288) <> 0
@@ -60,10 +60,10 @@ Partial Public Class frmReceivedDetail
             cond = (If(found, 1, 0) = ResourceReader.ReadInt32(117300))
             If cond Then
                 If AppFlags.IsQuietMode AndAlso (If(KestrelHolder.GetLimit(dgvReceived) < ResourceReader.ReadInt32(117304), 1, 0) = ResourceReader.ReadInt32(117308)) Then
-                    SelfHolder112.Call(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(117312), MessageBoxButtons), CType(ResourceReader.ReadInt32(117316), MessageBoxIcon))
+                    MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(117312), MessageBoxButtons), CType(ResourceReader.ReadInt32(117316), MessageBoxIcon))
                     ReaderCloser.Invoke(DatabaseModule.Reader)
-                    SlotHolder062.Invoke(cmd)
-                    Holder114.Invoke(ctlProgress)
+                    ObjectDisposer.Invoke(cmd)
+                    TextResetter.Invoke(ctlProgress)
                     Holder043.Invoke(ctlProgress)
                     result = ResourceReader.ReadInt32(117320) <> 0
                     Return result
@@ -71,33 +71,33 @@ Partial Public Class frmReceivedDetail
                 Dim rows As DataGridViewRowCollection = Holder41.Invoke(dgvReceived)
                 values = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(117324))
                 values(ResourceReader.ReadInt32(117328)) = newRowIndex
-                ProtectedSelfHolder130.Invoke(rows, values)
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117332)),
+                GridRowAdder.Invoke(rows, values)
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117332)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117336)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117336)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8985))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117340)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117340)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9004))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117344)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117344)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(124523))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117348)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117348)),
                                               SlotHolder026.Call(DoubleConverter.Call(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(9027)))), StringTable2.GetString(10638)))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117352)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117352)),
                                               StringTable2.GetString(18971))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117356)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117356)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18453))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117360)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117360)),
                                               StringTable2.GetString(10638))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117364)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117364)),
                                               StringTable2.GetString(12928))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117368)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117368)),
                                               StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117372))),
                                                                   CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117376)))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117380)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117380)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18495))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117384)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117384)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18510))))
-                ProtectedSelfHolder146.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117388)),
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117388)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18529))))
                 CalculateReceivedTotals()
                 result = ResourceReader.ReadInt32(117392) <> 0
@@ -105,7 +105,7 @@ Partial Public Class frmReceivedDetail
         End If
         Finally
             ReaderCloser.Invoke(DatabaseModule.Reader)
-            SlotHolder062.Invoke(cmd)
+            ObjectDisposer.Invoke(cmd)
         End Try
         SlotHolder075.Invoke(ctlProgress, "")
         Holder043.Invoke(ctlProgress)

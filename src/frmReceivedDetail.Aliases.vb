@@ -304,9 +304,9 @@ Partial Public Class frmReceivedDetail
         OnValidateAndRefresh(sender, e)
     End Sub
 
-    ''' <summary>Closing the window disposes it, as SlotHolder062 does.</summary>
+    ''' <summary>Closing the window disposes it, as ObjectDisposer does.</summary>
     Private Sub UnLockedBy()
-        SlotHolder062.Invoke(Me)
+        ObjectDisposer.Invoke(Me)
     End Sub
 
     Private Sub LoadDetails()

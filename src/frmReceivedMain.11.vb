@@ -42,20 +42,20 @@ Partial Public Class frmReceivedMain
         End Select
         ' The column names here are the same string ids the reader loop uses below. Renaming a
         ' column on only one side breaks the lookup for that field.
-        _receivedTable = SelfHolder137.Call()
+        _receivedTable = DataTableFactory.Invoke()
 
-        Dim column01 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
-        Dim column02 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27341), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
-        Dim column03 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim column04 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), IsleHolder.Call(DateTimeRef.GetDateTimeTypeHandle()))
-        Dim column05 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(232424), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim column06 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(8985), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim column07 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9004), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim column08 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9027), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column09 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(18436), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column10 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32664), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column11 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32714), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column12 As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(137844), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column01 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
+        Dim column02 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27341), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
+        Dim column03 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), IsleHolder.Call(StringRef.GetStringTypeHandle()))
+        Dim column04 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), IsleHolder.Call(DateTimeRef.GetDateTimeTypeHandle()))
+        Dim column05 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(232424), IsleHolder.Call(StringRef.GetStringTypeHandle()))
+        Dim column06 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(8985), IsleHolder.Call(StringRef.GetStringTypeHandle()))
+        Dim column07 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9004), IsleHolder.Call(StringRef.GetStringTypeHandle()))
+        Dim column08 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9027), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column09 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(18436), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column10 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32664), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column11 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32714), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column12 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(137844), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
 
         ' The positions written into values have to follow the order in which the columns are
         ' added above. The row is added by position, not by name.
@@ -63,14 +63,14 @@ Partial Public Class frmReceivedMain
         ' The call on the connection runs only when its state value equals the stored number. A
         ' connection in any other state is used as it is.
         Dim flag As Boolean = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(124268)
-        If flag Then Holder081.Invoke(DatabaseModule.Connection)
+        If flag Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         DatabaseModule.Command = JuniperHolder.Call(DatabaseModule.SqlText, DatabaseModule.Connection)
-        DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+        DatabaseModule.Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
         Try
         ' rowCount counts every record the reader returns, not only the rows added to the table. A
         ' record rejected by the check below still raises the shown count.
         rowCount = ResourceReader.ReadInt32(124272)
-        While InstanceHolder109.Invoke(DatabaseModule.Reader)
+        While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
             flag = RavenHolder.Invoke(DatabaseModule.Reader)
             If flag Then
                 Dim rows As DataRowCollection = CommentHolder.Invoke(_receivedTable)
@@ -87,7 +87,7 @@ Partial Public Class frmReceivedMain
                 values(ResourceReader.ReadInt32(124316)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(32664))
                 values(ResourceReader.ReadInt32(124320)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(32714))
                 values(ResourceReader.ReadInt32(124324)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(137844))
-                Dim newRow As DataRow = Holder1072.Invoke(rows, values)
+                Dim newRow As DataRow = DataRowAdder.Invoke(rows, values)
             End If
             rowCount = rowCount + ResourceReader.ReadInt32(124328)
         End While
@@ -95,7 +95,7 @@ Partial Public Class frmReceivedMain
         ' state is therefore reset only after the whole query has finished.
         Finally
             ReaderCloser.Invoke(DatabaseModule.Reader)
-            SlotHolder062.Invoke(DatabaseModule.Command)
+            ObjectDisposer.Invoke(DatabaseModule.Command)
         End Try
         ' The search text is cleared so that no earlier filter text stays in the box over the
         ' freshly loaded rows.
@@ -104,8 +104,8 @@ Partial Public Class frmReceivedMain
         ModuleHolder.Invoke(lblRowCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
         ' picRowCount is placed from two values of lblRowCount plus a stored offset. It has to be
         ' set after the label text, so that it follows the label's new size.
-        AddressHolder.Invoke(picRowCount, CompanyHolder.Invoke(lblRowCount) + InstanceHolder021.Invoke(lblRowCount) + ResourceReader.ReadInt32(124332))
-        SlotHolder111.Invoke(QuailHolder.Invoke(gridReceived), ResourceReader.ReadInt32(124336) <> 0)
+        AddressHolder.Invoke(picRowCount, CompanyHolder.Invoke(lblRowCount) + ControlWidthReader.Invoke(lblRowCount) + ResourceReader.ReadInt32(124332))
+        RowMultiSelectOptionSetter.Invoke(QuailHolder.Invoke(gridReceived), ResourceReader.ReadInt32(124336) <> 0)
         ExtraCharges.Invoke(btnEdit, ResourceReader.ReadInt32(124340) <> 0)
         ExtraCharges.Invoke(btnDelete, ResourceReader.ReadInt32(124344) <> 0)
         Return _receivedTable

@@ -26,31 +26,31 @@ Partial Public Class frmReceivedMain
             End If
             GridRefresher.Invoke(Me.gvDetails)
             CostCenters.Invoke(QuantityRounder.Invoke(Me.gvDetails))
-            Holder112.Invoke(DepartmentHolder.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124360) <> 0)
+            ShowGroupedColumnsSetter.Invoke(DepartmentHolder.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124360) <> 0)
             ' Each column setting looks the column up again by name. Renaming a field means
             ' changing every lookup of that name.
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(232424)), ResourceReader.ReadInt32(124364))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(232424)), ResourceReader.ReadInt32(124364))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(232424)), ResourceReader.ReadInt32(124368) <> 0)
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(235996)), ResourceReader.ReadInt32(124372))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(235996)), ResourceReader.ReadInt32(124372))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(235996)), ResourceReader.ReadInt32(124376) <> 0)
 
             ' Each summary follows the same order: create, set the field name, configure, then add
             ' to the view's summary collection.
-            summary1 = Holder120.Run()
-            Holder084.Invoke(summary1, StringTable2.GetString(235996))
+            summary1 = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(summary1, StringTable2.GetString(235996))
             Dim summaryIndex1 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary1)
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124380), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124380), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
-            summary2 = Holder120.Run()
-            Holder084.Invoke(summary2, StringTable2.GetString(137844))
+            summary2 = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(summary2, StringTable2.GetString(137844))
             SummaryTypeSetter.Invoke(summary2, CType(ResourceReader.ReadInt32(124384), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(summary2, StringTable2.GetString(139273))
             ' Attaches the summary to the grid column that has the same field name.
             QuarryHolder.Invoke(summary2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(137844)))
             Dim summaryIndex2 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary2)
 
-            summary3 = Holder120.Run()
-            Holder084.Invoke(summary3, StringTable2.GetString(18436))
+            summary3 = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(summary3, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(summary3, CType(ResourceReader.ReadInt32(124388), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(summary3, StringTable2.GetString(139318))
             QuarryHolder.Invoke(summary3, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(18436)))
@@ -65,7 +65,7 @@ Partial Public Class frmReceivedMain
         Dim skip As Boolean = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124392)
         If Not skip Then
             Try
-                saveDialog = SelfHolder002.Run()
+                saveDialog = SaveFileDialogFactory.Execute()
                 ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124396) <> 0)
                 ' The dialog filter depends on whether the view value is below a stored threshold.
                 skip = PanelRegistry.Invoke(Me.gvDetails) < ResourceReader.ReadInt32(124400)
@@ -74,29 +74,29 @@ Partial Public Class frmReceivedMain
                 Else
                     ReorderRules.Invoke(saveDialog, StringTable2.GetString(33835))
                 End If
-                ProtectedSelfHolder053.Invoke(saveDialog, StringTable2.GetString(33872))
+                FileDialogTitleSetter.Invoke(saveDialog, StringTable2.GetString(33872))
                 PriceHistory.Invoke(saveDialog, StringTable2.GetString(33909))
-                SlotHolder094.Invoke(saveDialog, StringDateHelpers.NormalizeText(SelfHolder074.Run()))
+                DialogFileNameSetter.Invoke(saveDialog, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
                 ReportFilter.Invoke(saveDialog, ResourceReader.ReadInt32(124404) <> 0)
                 ' A file is written and opened only for one dialog result. Any other result skips
                 ' both.
                 skip = CInt(BranchHolder.Invoke(saveDialog)) = ResourceReader.ReadInt32(124408)
                 If skip Then
-                    ' The answer to this prompt chooses which writer (Holder107 or ReceiptHolder2)
+                    ' The answer to this prompt chooses which writer (GridXlsExporter or GridXlsxExporter)
                     ' exports gcDetails to the chosen path.
                     If SlotHolder106.Run(Formatter.Run(AuditHolder.Invoke(saveDialog), ResourceReader.ReadInt32(124412)), StringTable2.GetString(33918), ResourceReader.ReadInt32(124416) <> 0) = ResourceReader.ReadInt32(124420) Then
-                        Holder107.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
+                        GridXlsExporter.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
                     Else
-                        ReceiptHolder2.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
+                        GridXlsxExporter.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
                     End If
                     ' Opens the file just written, using the path taken from the dialog.
-                    Using openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
+                    Using openProcess As Process = ProcessStarter.Execute(AuditHolder.Invoke(saveDialog))
                     End Using
                 End If
             Catch ex As Exception
                 ' Failures from the dialog, the export or the opening step all end up here and are
                 ' reported with the exception text.
-                Dim errorResult As DialogResult = SelfHolder112.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+                Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             ' This call is outside the Try, so it runs whether the export succeeded or threw.
             ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124432) <> 0)
@@ -111,30 +111,30 @@ Partial Public Class frmReceivedMain
         If Not skip Then
             ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124440) <> 0)
             Try
-            saveDialog = SelfHolder002.Run()
+            saveDialog = SaveFileDialogFactory.Execute()
             ReorderRules.Invoke(saveDialog, StringTable2.GetString(33925))
-            ProtectedSelfHolder053.Invoke(saveDialog, StringTable2.GetString(33968))
+            FileDialogTitleSetter.Invoke(saveDialog, StringTable2.GetString(33968))
             PriceHistory.Invoke(saveDialog, StringTable2.GetString(34003))
-            SlotHolder094.Invoke(saveDialog, StringDateHelpers.NormalizeText(SelfHolder074.Run()))
+            DialogFileNameSetter.Invoke(saveDialog, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
             ReportFilter.Invoke(saveDialog, ResourceReader.ReadInt32(124444) <> 0)
             skip = CInt(BranchHolder.Invoke(saveDialog)) = ResourceReader.ReadInt32(124448)
             If skip Then
                 ' The view setting is applied before the printing system is created.
-                InstanceHolder120.Invoke(ControlAccessor.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124452) <> 0)
-                printSystem = SelfHolder093.Run()
+                PrintAutoWidthSetter.Invoke(ControlAccessor.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124452) <> 0)
+                printSystem = PrintingSystemFactory.Execute()
                 printLink = ListItemFactory.Run(printSystem)
-                ' gcDetails is attached to the link before SlotHolder121 and the export call use
+                ' gcDetails is attached to the link before PrintLinkDocumentCreator and the export call use
                 ' it.
                 BellHolder.Invoke(printLink, Me.gcDetails)
-                SlotHolder121.Invoke(printLink)
-                ProtectedSelfHolder071.Invoke(Holder1252.Invoke(printLink), AuditHolder.Invoke(saveDialog))
+                PrintLinkDocumentCreator.Invoke(printLink)
+                PdfExporter.Invoke(PrintingSystemReader.Invoke(printLink), AuditHolder.Invoke(saveDialog))
                 printLink.Dispose()
                 printSystem.Dispose()
-                Using openProcess As Process = InstanceHolder146.Run(AuditHolder.Invoke(saveDialog))
+                Using openProcess As Process = ProcessStarter.Execute(AuditHolder.Invoke(saveDialog))
                 End Using
             End If
             Catch ex As Exception
-                Dim errorResult As DialogResult = SelfHolder112.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+                Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124456) <> 0)
         End If
@@ -147,22 +147,22 @@ Partial Public Class frmReceivedMain
         If Not (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(124460)) Then
             GridBinder.Invoke(Me.gcDetails, BuildReceivedTable(CByte(ResourceReader.ReadInt32(124464)), AppFlags.CurrentMode))
             ConfigureGridColumns2()
-            Holder076.Invoke(Me)
+            WindowLayoutPerformer.Invoke(Me)
             GridRefresher.Invoke(Me.gvDetails)
             CostCenters.Invoke(QuantityRounder.Invoke(Me.gvDetails))
-            SlotHolder144.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(11681)), ResourceReader.ReadInt32(124468))
-            Holder055.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124472), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
+            GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(11681)), ResourceReader.ReadInt32(124468))
+            GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124472), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             ' This summary is added without a column link; only the second one is tied to a
             ' column.
-            Dim gridsum1 As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Run()
-            Holder084.Invoke(gridsum1, StringTable2.GetString(235996))
+            Dim gridsum1 As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(gridsum1, StringTable2.GetString(235996))
             SummaryTypeSetter.Invoke(gridsum1, CType(ResourceReader.ReadInt32(124476), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(gridsum1, StringTable2.GetString(31885))
             Dim summaryIndex1 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum1)
 
-            Dim gridsum2 As DevExpress.XtraGrid.GridGroupSummaryItem = Holder120.Run()
-            Holder084.Invoke(gridsum2, StringTable2.GetString(27584))
+            Dim gridsum2 As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
+            SummaryFieldNameSetter.Invoke(gridsum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(gridsum2, CType(ResourceReader.ReadInt32(124480), DevExpress.Data.SummaryItemType))
             ScheduleHolder.Invoke(gridsum2, StringTable2.GetString(31930))
             QuarryHolder.Invoke(gridsum2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(27584)))

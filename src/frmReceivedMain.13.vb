@@ -41,26 +41,26 @@ Partial Public Class frmReceivedMain
         End Select
 
         ' A new table replaces the previous one on every call.
-        _receivedTable = SelfHolder137.Call()
+        _receivedTable = DataTableFactory.Invoke()
         ' The column name strings here must stay the same as the reader field names read
         ' below, in the same order as the rowValues slots.
-        Dim firstColumn As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
-        Dim secondColumn As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim thirdColumn As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), IsleHolder.Call(DateTimeRef.GetDateTimeTypeHandle()))
-        Dim fourthColumn As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(11681), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim fifthColumn As DataColumn = Holder128.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27584), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim firstColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
+        Dim secondColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), IsleHolder.Call(StringRef.GetStringTypeHandle()))
+        Dim thirdColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), IsleHolder.Call(DateTimeRef.GetDateTimeTypeHandle()))
+        Dim fourthColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(11681), IsleHolder.Call(StringRef.GetStringTypeHandle()))
+        Dim fifthColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27584), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
 
-        If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(124560) Then Holder081.Invoke(DatabaseModule.Connection)
+        If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(124560) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         DatabaseModule.Command = JuniperHolder.Call(DatabaseModule.SqlText, DatabaseModule.Connection)
         ' Command and Reader live in the shared DatabaseModule, so this overwrites whatever
         ' another caller left there.
-        DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+        DatabaseModule.Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
         Try
         rowCount = ResourceReader.ReadInt32(124564)
 
         ' rowCount goes up for every record read, including those the inner check skips, so
         ' the count shown can exceed the rows in the table.
-        While InstanceHolder109.Invoke(DatabaseModule.Reader)
+        While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
             If RavenHolder.Invoke(DatabaseModule.Reader) Then
                 Dim rows As DataRowCollection = CommentHolder.Invoke(_receivedTable)
                 rowValues = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(124568))
@@ -69,7 +69,7 @@ Partial Public Class frmReceivedMain
                 rowValues(ResourceReader.ReadInt32(124580)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(235996))
                 rowValues(ResourceReader.ReadInt32(124584)) = SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(11681)))
                 rowValues(ResourceReader.ReadInt32(124588)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584))
-                Holder1072.Invoke(rows, rowValues)
+                DataRowAdder.Invoke(rows, rowValues)
             End If
             rowCount += ResourceReader.ReadInt32(124592)
         End While
@@ -77,15 +77,15 @@ Partial Public Class frmReceivedMain
         ' The reader is released before the command it came from.
         Finally
             ReaderCloser.Invoke(DatabaseModule.Reader)
-            SlotHolder062.Invoke(DatabaseModule.Command)
+            ObjectDisposer.Invoke(DatabaseModule.Command)
         End Try
         SlotHolder075.Invoke(txtSearch, "")
         Holder043.Invoke(txtSearch)
         ModuleHolder.Invoke(lblCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
         ' Placed from two measurements of lblCount plus a fixed offset, so it must run after
         ' the count text is set on the line above.
-        AddressHolder.Invoke(lblBesideCount, CompanyHolder.Invoke(lblCount) + InstanceHolder021.Invoke(lblCount) + ResourceReader.ReadInt32(124596))
-        SlotHolder111.Invoke(QuailHolder.Invoke(grdReceived), ResourceReader.ReadInt32(124600) <> 0)
+        AddressHolder.Invoke(lblBesideCount, CompanyHolder.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(124596))
+        RowMultiSelectOptionSetter.Invoke(QuailHolder.Invoke(grdReceived), ResourceReader.ReadInt32(124600) <> 0)
         ExtraCharges.Invoke(ctlFirstOption, ResourceReader.ReadInt32(124604) <> 0)
         ExtraCharges.Invoke(ctlSecondOption, ResourceReader.ReadInt32(124608) <> 0)
         ' The returned table is the same instance kept in _receivedTable.

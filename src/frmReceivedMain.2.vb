@@ -30,7 +30,7 @@ Partial Public Class frmReceivedMain
     End Sub
 
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        Global.Support.SlotHolder062.Attach(Me)
+        Global.Support.ObjectDisposer.Invoke(Me)
         CloseOtherForm(Me)
     End Sub
 

@@ -14,11 +14,11 @@ Partial Public Class frmReceivedMain
         ' read.
         If PanelRegistry.Invoke(gvReceived) = ResourceReader.ReadInt32(123536) Then Exit Sub
         If AppFlags.IsQuietMode Then
-            SelfHolder112.Execute(StringTable2.GetString(31967), StringTable2.GetString(9311), ResourceReader.ReadInt32(123540), ResourceReader.ReadInt32(123544)) : Exit Sub
+            MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), ResourceReader.ReadInt32(123540), ResourceReader.ReadInt32(123544)) : Exit Sub
         End If
         Try
-            RecID = Holder23.Execute(SelfHolder134.Invoke(CriteriaBuilder.Invoke(gvReceived, ProtectedSelfHolder041.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(241398)))))
-            VNo = SelfHolder134.Invoke(CriteriaBuilder.Invoke(gvReceived, ProtectedSelfHolder041.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(235954))))
+            RecID = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(241398)))))
+            VNo = SelfHolder134.Invoke(CriteriaBuilder.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(235954))))
             ' A record id equal to the stored value stops here, so no count query, prompt or
             ' statement runs.
             If RecID = ResourceReader.ReadInt32(123548) Then Exit Sub
@@ -27,33 +27,33 @@ Partial Public Class frmReceivedMain
             Try
                 ' This query runs before the prompt. When its result exceeds the stored limit, the
                 ' user is shown a message naming VNo and nothing is changed.
-                If ProtectedSelfHolder081.Invoke(_database, StrSQL) > ResourceReader.ReadInt32(123552) Then
-                    SelfHolder112.Execute(InstanceHolder095.Execute(StringTable2.GetString(73852), VNo, StringTable2.GetString(136272)), StringTable2.GetString(3923), ResourceReader.ReadInt32(123556), ResourceReader.ReadInt32(123560))
+                If RecordCountReader.Invoke(_database, StrSQL) > ResourceReader.ReadInt32(123552) Then
+                    MessageBoxPrompter.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), VNo, StringTable2.GetString(136272)), StringTable2.GetString(3923), ResourceReader.ReadInt32(123556), ResourceReader.ReadInt32(123560))
                     Exit Sub
                 End If
             Catch ex As Exception
                 ' A failing query also ends the method before the prompt.
-                SelfHolder112.Execute(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
+                MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
                 Exit Sub
             End Try
-            rst = CByte(SharedHolder117.Execute(DayHolder.Execute(StringTable2.GetString(249409), VNo), StringTable2.GetString(32208), ResourceReader.ReadInt32(123572), ResourceReader.ReadInt32(123576), ResourceReader.ReadInt32(123580)))
+            rst = CByte(DefaultButtonMessageBoxShower.Invoke(DayHolder.Execute(StringTable2.GetString(249409), VNo), StringTable2.GetString(32208), ResourceReader.ReadInt32(123572), ResourceReader.ReadInt32(123576), ResourceReader.ReadInt32(123580)))
             If rst = ResourceReader.ReadInt32(123584) Then
                 DatabaseModule.SqlText = DayHolder.Execute(StringTable2.GetString(249512), SlotHolder009.Execute(RecID))
                 ' The shared connection is opened only when its state matches the stored value, so
                 ' an open connection is reused.
-                If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(123588) Then Holder081.Invoke(DatabaseModule.Connection)
+                If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(123588) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
                 cmd = PlanHolder.Execute()
-                Holder49.Invoke(cmd, DatabaseModule.Connection)
+                CommandConnectionSetter.Invoke(cmd, DatabaseModule.Connection)
                 StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
-                DatabaseModule.Reader = ProtectedSelfHolder095.Invoke(cmd)
+                DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmd)
                 Try
-                While InstanceHolder109.Invoke(DatabaseModule.Reader)
+                While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
                     ' Each row read gives one statement built from five parts, the last one empty.
                     SqlParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(123592))
                     SqlParts(ResourceReader.ReadInt32(123596)) = StringTable2.GetString(32342)
                     SqlParts(ResourceReader.ReadInt32(123600)) = StaffRoster.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
                     SqlParts(ResourceReader.ReadInt32(123604)) = StringTable2.GetString(32439)
-                    SqlParts(ResourceReader.ReadInt32(123608)) = SlotHolder009.Execute(Holder23.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
+                    SqlParts(ResourceReader.ReadInt32(123608)) = SlotHolder009.Execute(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                     SqlParts(ResourceReader.ReadInt32(123612)) = ""
                     DatabaseModule.SqlText = SharedHolder031.Execute(SqlParts)
                     ZincHolder.Invoke(_database, DatabaseModule.SqlText)
@@ -69,14 +69,14 @@ Partial Public Class frmReceivedMain
                     ZincHolder.Invoke(_database, StrSQL)
                     MeterHolder.Invoke(ReportContext.ActiveDocument.ReceiptForm)
                 End If
-                BarcodeLabels.Invoke(gvReceived, ProtectedSelfHolder041.Invoke(gvReceived))
+                BarcodeLabels.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived))
                 ModuleHolder.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(PanelRegistry.Invoke(gvReceived)), StringTable2.GetString(29550)))
                 ' lblCountTail is placed from two measures of lblCount plus a fixed offset, so it
                 ' moves when the count text changes.
-                AddressHolder.Invoke(lblCountTail, CompanyHolder.Invoke(lblCount) + InstanceHolder021.Invoke(lblCount) + ResourceReader.ReadInt32(123616))
+                AddressHolder.Invoke(lblCountTail, CompanyHolder.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(123616))
             End If
         Catch ex As Exception
-            SelfHolder112.Execute(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
+            MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
         End Try
     End Sub
 
@@ -87,6 +87,6 @@ Partial Public Class frmReceivedMain
         ' Masking with &HFF keeps only the low 8 bits, so CByte cannot overflow.
         GridBinder.Invoke(gcReceived, LoadReceivedList(CByte(ResourceReader.ReadInt32(123624) And &HFF)))
         ConfigureGridColumns()
-        ProtectedSelfHolder103.Invoke(Me)
+        WindowLayoutRefresher.Invoke(Me)
     End Sub
 End Class

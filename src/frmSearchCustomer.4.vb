@@ -150,11 +150,11 @@ Partial Public Class frmSearchCustomer
     End Sub
 
     Private Sub HandleSearchKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        ' Only one key runs the search. PerformSearch receives the event before StockTracker2
+        ' Only one key runs the search. PerformSearch receives the event before KeyHandledSetter
         ' changes it.
         If PurchaseLedger.Run(e) = ResourceReader.ReadInt32(129096) Then
             Me.PerformSearch(LedgerHolder.Invoke(sender), e)
-            StockTracker2.Run(e, ResourceReader.ReadInt32(129100) <> 0)
+            KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(129100) <> 0)
         End If
     End Sub
 
@@ -170,11 +170,11 @@ Partial Public Class frmSearchCustomer
     Public Sub GroupAllData()
         GridRefresher.Run(GridView3)
         YarrowHolder.Run(ProtectedSelfHolder123.Run(GridView3), ResourceReader.ReadInt32(129104) <> 0)
-        Holder055.Run(ProtectedSelfHolder123.Run(GridView3), CType(ResourceReader.ReadInt32(129108), GroupFooterShowMode))
-        Dim col As GridColumn = SharedHolder129.Invoke()
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Run(GridView3), CType(ResourceReader.ReadInt32(129108), GroupFooterShowMode))
+        Dim col As GridColumn = GridColumnFactory.Invoke()
         col = CypressHolder.Run(UnitHolder.Run(GridView3), StringTable2.GetString(14163))
-        SummaryTypeSetter.Run(Holder003.Run(col), CType(ResourceReader.ReadInt32(129112), SummaryItemType))
-        ScheduleHolder.Run(Holder003.Run(col), StringTable2.GetString(31559))
+        SummaryTypeSetter.Run(ColumnSummaryItemGetter.Invoke(col), CType(ResourceReader.ReadInt32(129112), SummaryItemType))
+        ScheduleHolder.Run(ColumnSummaryItemGetter.Invoke(col), StringTable2.GetString(31559))
         Dim summaryItem As GridGroupSummaryItem = WatermarkHolder.Run(QuantityRounder.Run(GridView3), CType(ResourceReader.ReadInt32(129116), SummaryItemType), StringTable2.GetString(14163))
     End Sub
 
@@ -186,7 +186,7 @@ Partial Public Class frmSearchCustomer
             ' The chosen value is written to the shared DatabaseModule.UserName before the form
             ' closes. HandleCloseClick closes without writing it, so closing that way leaves the
             ' previous value in place.
-            DatabaseModule.UserName = SharedHolder062.Invoke(Holder067.Run(GridView3, ProtectedSelfHolder115.Run(GridView3)(ResourceReader.ReadInt32(129124)), StringTable2.GetString(14163)))
+            DatabaseModule.UserName = SharedHolder062.Invoke(GridViewCellValueReader.Invoke(GridView3, SelectedRowHandlesReader.Invoke(GridView3)(ResourceReader.ReadInt32(129124)), StringTable2.GetString(14163)))
             FormCloser.Run(Me)
         End If
     End Sub

@@ -21,22 +21,22 @@ Partial Class frmStartControl
         Dim location As Point = Nothing
         ' Integer division drops the remainder, so an odd difference lands the panel one pixel
         ' short of exact.
-        Support.GoodsReceiptHolder.Execute(location, (Support.InstanceHolder021.Invoke(Support.ReportContext.ActiveDocument.Current) - Support.InstanceHolder021.Invoke(ItemPanel1)) \ Support.ResourceReader.ReadInt32(134248), Support.Holder147.Invoke(SlidePanel1) - Support.ResourceReader.ReadInt32(134252))
-        Support.InstanceHolder031.Invoke(panel, location)
+        Support.GoodsReceiptHolder.Execute(location, (Support.ControlWidthReader.Invoke(Support.ReportContext.ActiveDocument.Current) - Support.ControlWidthReader.Invoke(ItemPanel1)) \ Support.ResourceReader.ReadInt32(134248), Support.ControlTopReader.Invoke(SlidePanel1) - Support.ResourceReader.ReadInt32(134252))
+        Support.ControlLocationSetter.Invoke(panel, location)
         Dim itemPanel As DevComponents.DotNetBar.ItemPanel = ItemPanel1
         ' The same location variable is reused after ItemPanelSum has already received its point.
-        Support.GoodsReceiptHolder.Execute(location, (Support.InstanceHolder021.Invoke(Support.ReportContext.ActiveDocument.Current) - Support.InstanceHolder021.Invoke(ItemPanel1)) \ Support.ResourceReader.ReadInt32(134256) + Support.ResourceReader.ReadInt32(134260), Support.ProtectedSelfHolder111.Invoke(SlidePanel2) \ Support.ResourceReader.ReadInt32(134264) + Support.ProtectedSelfHolder111.Invoke(SlidePanel2) - Support.ResourceReader.ReadInt32(134268))
-        Support.InstanceHolder031.Invoke(itemPanel, location)
+        Support.GoodsReceiptHolder.Execute(location, (Support.ControlWidthReader.Invoke(Support.ReportContext.ActiveDocument.Current) - Support.ControlWidthReader.Invoke(ItemPanel1)) \ Support.ResourceReader.ReadInt32(134256) + Support.ResourceReader.ReadInt32(134260), Support.ControlHeightReader.Invoke(SlidePanel2) \ Support.ResourceReader.ReadInt32(134264) + Support.ControlHeightReader.Invoke(SlidePanel2) - Support.ResourceReader.ReadInt32(134268))
+        Support.ControlLocationSetter.Invoke(itemPanel, location)
         ' The sales figures are recomputed after the panels are placed, each time this handler
         ' runs.
-        Support.SelfHolder038.Execute(Me, e)
+        Support.PanelLayoutRefresher.Execute(Me, e)
         ExportDailySales()
         ExportWeeklySales()
         ExportMonthlySales()
     End Sub
 
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs)
-        Support.SlotHolder062.Invoke(Me)
+        Support.ObjectDisposer.Invoke(Me)
         Support.XericHolder.Execute(Me)
     End Sub
 
@@ -45,7 +45,7 @@ Partial Class frmStartControl
         ' set entry must stay in byte range.
         Support.FuelHolder.Execute(Support.LocaleHolder.Execute(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(134272), CType(Support.ResourceReader.ReadInt32(134276), FontStyle), CType(Support.ResourceReader.ReadInt32(134280), GraphicsUnit), CByte(Support.ResourceReader.ReadInt32(134284))))
         ' Any nonzero stored value counts as True, not only 1.
-        Support.Holder049.Invoke(Me, Support.ResourceReader.ReadInt32(134288) <> 0)
+        Support.ControlBoxSetter.Invoke(Me, Support.ResourceReader.ReadInt32(134288) <> 0)
         Support.VesperHolder.Invoke(Me, Support.ResourceReader.ReadInt32(134292) <> 0)
         Support.DrinkHolder.Invoke(Me, Support.ResourceReader.ReadInt32(134296) <> 0)
         ' Converting an integer to FormBorderStyle does not check it, so an undefined number

@@ -14,44 +14,44 @@ Partial Public Class frmStartControl
         Dim isMatch As Boolean
         Try
             DatabaseModule.Command = PlanHolder.Run()
-            ' Holder081 runs on the shared connection only when YewHolder's result for it equals
+            ' ConnectionOpener runs on the shared connection only when YewHolder's result for it equals
             ' the stored value.
             isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134304)
             If isMatch Then
-                Holder081.Invoke(DatabaseModule.Connection)
+                ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
-            Holder49.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
+            CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
             StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
-            reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             ' The sum starts from a stored value rather than from the first row, so a query with
             ' no rows shows that starting value. Each row adds the same column as a Double; rows
             ' of 12.5 and 7.5 add 20 to it.
             total = ResourceReader.ReadDouble(134308)
-            Do While InstanceHolder109.Invoke(reader)
+            Do While DataReaderAdvancer.Invoke(reader)
                 total += DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(reader, StringTable2.GetString(264369))))
             Loop
-            ' The reader is closed before SlotHolder062 acts on the command that produced it.
+            ' The reader is closed before ObjectDisposer acts on the command that produced it.
             ReaderCloser.Invoke(reader)
-            SlotHolder062.Invoke(DatabaseModule.Command)
+            ObjectDisposer.Invoke(DatabaseModule.Command)
             ' The label is only replaced after every row has been read, so a failure part-way
             ' leaves the previous figure showing.
             ModuleHolder.Invoke(lblDailySales, InstanceHolder095.Run(StringTable2.GetString(264396), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
-                SlotHolder062.Invoke(DatabaseModule.Command)
+                ObjectDisposer.Invoke(DatabaseModule.Command)
             End If
             ' Only an exception whose text check scores above the stored limit leads to the
             ' message and the helper start. Every other exception is dropped here, and the label
             ' keeps whatever it showed before.
-            isMatch = SlotHolder010.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134316), CompareMethod)) > ResourceReader.ReadInt32(134320)
+            isMatch = TextPositionFinder.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134316), CompareMethod)) > ResourceReader.ReadInt32(134320)
             If isMatch Then
-                Dim result As DialogResult = SelfHolder112.Run(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134324), MessageBoxButtons), CType(ResourceReader.ReadInt32(134328), MessageBoxIcon))
-                Dim startedProcess As Process = InstanceHolder146.Run(StringTable2.GetString(264757))
-                ' The closing flag is set before SlotHolder081 runs, so that call already sees the
+                Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134324), MessageBoxButtons), CType(ResourceReader.ReadInt32(134328), MessageBoxIcon))
+                Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
+                ' The closing flag is set before ApplicationExiter runs, so that call already sees the
                 ' new value.
                 AppFlags.IsClosing = ResourceReader.ReadInt32(134332) <> 0
-                SlotHolder081.Run()
+                ApplicationExiter.Run()
             End If
         End Try
     End Sub
@@ -69,29 +69,29 @@ Partial Public Class frmStartControl
             DatabaseModule.Command = PlanHolder.Run()
             isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134336)
             If isMatch Then
-                Holder081.Invoke(DatabaseModule.Connection)
+                ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
-            Holder49.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
+            CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
             StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
-            reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             total = ResourceReader.ReadDouble(134340)
-            Do While InstanceHolder109.Invoke(reader)
+            Do While DataReaderAdvancer.Invoke(reader)
                 total += DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(reader, StringTable2.GetString(264369))))
             Loop
             ReaderCloser.Invoke(reader)
-            SlotHolder062.Invoke(DatabaseModule.Command)
+            ObjectDisposer.Invoke(DatabaseModule.Command)
             ModuleHolder.Invoke(lblWeeklySales, InstanceHolder095.Run(StringTable2.GetString(265352), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
-                SlotHolder062.Invoke(DatabaseModule.Command)
+                ObjectDisposer.Invoke(DatabaseModule.Command)
             End If
-            isMatch = SlotHolder010.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134348), CompareMethod)) > ResourceReader.ReadInt32(134352)
+            isMatch = TextPositionFinder.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134348), CompareMethod)) > ResourceReader.ReadInt32(134352)
             If isMatch Then
-                Dim result As DialogResult = SelfHolder112.Run(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
-                Dim startedProcess As Process = InstanceHolder146.Run(StringTable2.GetString(264757))
+                Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
+                Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
                 AppFlags.IsClosing = ResourceReader.ReadInt32(134364) <> 0
-                SlotHolder081.Run()
+                ApplicationExiter.Run()
             End If
         End Try
     End Sub
@@ -109,29 +109,29 @@ Partial Public Class frmStartControl
             DatabaseModule.Command = PlanHolder.Run()
             isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134368)
             If isMatch Then
-                Holder081.Invoke(DatabaseModule.Connection)
+                ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
-            Holder49.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
+            CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
             StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
-            reader = ProtectedSelfHolder095.Invoke(DatabaseModule.Command)
+            reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             total = ResourceReader.ReadDouble(134372)
-            Do While InstanceHolder109.Invoke(reader)
+            Do While DataReaderAdvancer.Invoke(reader)
                 total += DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(reader, StringTable2.GetString(264369))))
             Loop
             ReaderCloser.Invoke(reader)
-            SlotHolder062.Invoke(DatabaseModule.Command)
+            ObjectDisposer.Invoke(DatabaseModule.Command)
             ModuleHolder.Invoke(lblMonthlySales, InstanceHolder095.Run(StringTable2.GetString(265929), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
-                SlotHolder062.Invoke(DatabaseModule.Command)
+                ObjectDisposer.Invoke(DatabaseModule.Command)
             End If
-            isMatch = SlotHolder010.Run(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134380), CompareMethod)) > ResourceReader.ReadInt32(134384)
+            isMatch = TextPositionFinder.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134380), CompareMethod)) > ResourceReader.ReadInt32(134384)
             If isMatch Then
-                Dim result As DialogResult = SelfHolder112.Run(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
-                Dim startedProcess As Process = InstanceHolder146.Run(StringTable2.GetString(264757))
+                Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
+                Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
                 AppFlags.IsClosing = ResourceReader.ReadInt32(134396) <> 0
-                SlotHolder081.Run()
+                ApplicationExiter.Run()
             End If
         End Try
     End Sub

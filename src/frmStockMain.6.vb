@@ -16,13 +16,13 @@ Partial Public Class frmStockMain
         ' Starts empty so the function has a defined result before either branch assigns it.
         FormatMyDate = ""
 
-        Dim myYear As Integer = Holder48.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(MyDate, StringTable2.GetString(22572)), ResourceReader.ReadInt32(136432)))
+        Dim myYear As Integer = TextToIntegerConverter.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(MyDate, StringTable2.GetString(22572)), ResourceReader.ReadInt32(136432)))
 
-        Dim MyMonth As Integer = Holder48.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(MyDate, StringTable2.GetString(22572)), ResourceReader.ReadInt32(136436), ResourceReader.ReadInt32(136440)))
+        Dim MyMonth As Integer = TextToIntegerConverter.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(MyDate, StringTable2.GetString(22572)), ResourceReader.ReadInt32(136436), ResourceReader.ReadInt32(136440)))
 
         Dim first As Integer
 
-        Dim myHour As Integer = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(MyDate, StringTable2.GetString(22572)), ResourceReader.ReadInt32(136444)))
+        Dim myHour As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(MyDate, StringTable2.GetString(22572)), ResourceReader.ReadInt32(136444)))
 
         Dim str1() As String
 
@@ -30,7 +30,7 @@ Partial Public Class frmStockMain
         ' separator goes before it.
         If myHour > ResourceReader.ReadInt32(136448) Then
 
-            first = Holder48.Invoke(SelfHolder007.Invoke(myHour - ResourceReader.ReadInt32(136452)))
+            first = TextToIntegerConverter.Invoke(SelfHolder007.Invoke(myHour - ResourceReader.ReadInt32(136452)))
 
             str1 = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(136456))
 
@@ -75,12 +75,12 @@ Partial Public Class frmStockMain
             ' In quiet mode only a message is shown and nothing is deleted.
             If AppFlags.IsQuietMode Then
 
-                SelfHolder112.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(136536), MessageBoxButtons), CType(ResourceReader.ReadInt32(136540), MessageBoxIcon))
+                MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(136536), MessageBoxButtons), CType(ResourceReader.ReadInt32(136540), MessageBoxIcon))
 
             Else
                 ' If the focused row's id matches this value, the handler exits before touching
                 ' the grid or database.
-                If ExpiryMonitor.Invoke(Holder067.Run(Me.StockGridView, ProtectedSelfHolder115.Run(Me.StockGridView)(ResourceReader.ReadInt32(136544)), StringTable2.GetString(241398))) = ResourceReader.ReadInt32(136548) Then
+                If ExpiryMonitor.Invoke(GridViewCellValueReader.Invoke(Me.StockGridView, SelectedRowHandlesReader.Invoke(Me.StockGridView)(ResourceReader.ReadInt32(136544)), StringTable2.GetString(241398))) = ResourceReader.ReadInt32(136548) Then
                     Return
                 End If
 
@@ -88,12 +88,12 @@ Partial Public Class frmStockMain
 
                 ' The id is read again after Holder043.Run on the grid control, so that later
                 ' value is the one deleted.
-                itemId = ExpiryMonitor.Invoke(Holder067.Run(Me.StockGridView, ProtectedSelfHolder115.Run(Me.StockGridView)(ResourceReader.ReadInt32(136552)), StringTable2.GetString(241398)))
+                itemId = ExpiryMonitor.Invoke(GridViewCellValueReader.Invoke(Me.StockGridView, SelectedRowHandlesReader.Invoke(Me.StockGridView)(ResourceReader.ReadInt32(136552)), StringTable2.GetString(241398)))
 
-                itemName = SharedHolder062.Invoke(Holder067.Run(Me.StockGridView, ProtectedSelfHolder115.Run(Me.StockGridView)(ResourceReader.ReadInt32(136556)), StringTable2.GetString(235954)))
+                itemName = SharedHolder062.Invoke(GridViewCellValueReader.Invoke(Me.StockGridView, SelectedRowHandlesReader.Invoke(Me.StockGridView)(ResourceReader.ReadInt32(136556)), StringTable2.GetString(235954)))
 
                 ' CByte throws OverflowException if the dialog result is outside 0 to 255.
-                answer = CByte(SharedHolder117.Invoke(DayHolder.Invoke(StringTable2.GetString(32113), itemName), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(136560), MessageBoxButtons), CType(ResourceReader.ReadInt32(136564), MessageBoxIcon), CType(ResourceReader.ReadInt32(136568), MessageBoxDefaultButton)))
+                answer = CByte(DefaultButtonMessageBoxShower.Invoke(DayHolder.Invoke(StringTable2.GetString(32113), itemName), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(136560), MessageBoxButtons), CType(ResourceReader.ReadInt32(136564), MessageBoxIcon), CType(ResourceReader.ReadInt32(136568), MessageBoxDefaultButton)))
 
                 If answer = ResourceReader.ReadInt32(136572) Then
 

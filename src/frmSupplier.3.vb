@@ -9,13 +9,13 @@ Partial Class frmSupplier
     ''' call gets.
     ''' </summary>
     Private Sub ConfigureSupplierGrid()
-        Dim supplierView As DevExpress.XtraGrid.Views.Grid.GridView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(grdSupplier))
-        SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139548)))
+        Dim supplierView As DevExpress.XtraGrid.Views.Grid.GridView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(grdSupplier))
+        DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139548)))
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = supplierView
         ' A stored integer becomes a flag by "<> 0", so any nonzero value, not just 1, turns the
         ' option on.
         DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(139552) <> 0)
-        Holder006.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(139556) <> 0)
+        GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(139556) <> 0)
         SupplierHolder.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(139560) <> 0)
         TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(139564) <> 0)
         ' Everything from here applies to GridView2, not to the view taken from grdSupplier.
@@ -24,20 +24,20 @@ Partial Class frmSupplier
         ImportReader.Invoke(deletedView, ResourceReader.ReadInt32(139572))
         ' All fonts share the family from string 538. They differ only in the size read here and,
         ' for these two, the style.
-        Holder032.Invoke(Holder079.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139576), CType(ResourceReader.ReadInt32(139580), System.Drawing.FontStyle)))
-        Holder032.Invoke(Holder121.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139584), CType(ResourceReader.ReadInt32(139588), System.Drawing.FontStyle)))
-        Holder032.Invoke(ChequeHolder2.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139592)))
-        Holder032.Invoke(Holder1002.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139596)))
+        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139576), CType(ResourceReader.ReadInt32(139580), System.Drawing.FontStyle)))
+        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139584), CType(ResourceReader.ReadInt32(139588), System.Drawing.FontStyle)))
+        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139592)))
+        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139596)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139600)))
         WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(deletedView), ResourceReader.ReadInt32(139604) <> 0)
         ' CType to an enum does not range-check, so an out-of-range stored integer is passed
         ' through unchanged.
-        TaxHolder.Invoke(ProtectedSelfHolder125.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(deletedView))), CType(ResourceReader.ReadInt32(139608), DevExpress.Utils.WordWrap))
+        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView))), CType(ResourceReader.ReadInt32(139608), DevExpress.Utils.WordWrap))
         PagerHolder.Invoke(DepartmentHolder.Invoke(deletedView), CType(ResourceReader.ReadInt32(139612), DevExpress.Utils.DefaultBoolean))
-        InstanceHolder138.Invoke(DepartmentHolder.Invoke(deletedView), CType(ResourceReader.ReadInt32(139616), DevExpress.Utils.DefaultBoolean))
+        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(deletedView), CType(ResourceReader.ReadInt32(139616), DevExpress.Utils.DefaultBoolean))
         TernHolder.Invoke(DepartmentHolder.Invoke(deletedView), ResourceReader.ReadInt32(139620) <> 0)
-        ProtectedSelfHolder084.Invoke(deletedView, CType(ResourceReader.ReadInt32(139624), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
-        ProtectedSelfHolder011.Invoke(BarcodeScanner.Invoke(Holder096.Invoke(InstanceHolder092.Invoke(deletedView))), ResourceReader.ReadInt32(139628) <> 0)
-        Holder094.Invoke(QuailHolder.Invoke(deletedView), ResourceReader.ReadInt32(139632) <> 0)
+        FocusRectStyleSetter.Invoke(deletedView, CType(ResourceReader.ReadInt32(139624), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
+        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView))), ResourceReader.ReadInt32(139628) <> 0)
+        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(deletedView), ResourceReader.ReadInt32(139632) <> 0)
     End Sub
 End Class

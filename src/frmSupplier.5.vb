@@ -7,41 +7,41 @@ Partial Public Class frmSupplier
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub InitializeGridColumns()
-        Dim column As GridColumn = SharedHolder129.Create()
+        Dim column As GridColumn = GridColumnFactory.Invoke()
         CostCenters.Invoke(UnitHolder.Invoke(BodyMasterView1))
 
-        ' This first column gets the same string for both calls and skips SlotHolder145; every
-        ' later block passes SlotHolder145 that same string and gives ProtectedSelfHolder090 a
+        ' This first column gets the same string for both calls and skips ColumnFieldNameSetter; every
+        ' later block passes ColumnFieldNameSetter that same string and gives ProtectedSelfHolder090 a
         ' separate one.
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232376))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(232376))
         ' CType from Integer to an enum does not check the value, so a stored number outside
         ' UnboundColumnType is accepted and kept as an undefined member.
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140044), DevExpress.Data.UnboundColumnType))
-        Dim columnIndex As Integer = Holder036.Invoke(UnitHolder.Invoke(BodyMasterView1), column)
+        Dim columnIndex As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(BodyMasterView1), column)
         ' Any nonzero stored value counts as True, so 2 or -1 behave the same as 1.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140048) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232355))
-        SlotHolder145.Invoke(column, StringTable2.GetString(232355))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(232355))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(271471))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140052), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140056) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232397))
-        SlotHolder145.Invoke(column, StringTable2.GetString(232397))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(232397))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(32590))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140060), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140064) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232424))
-        SlotHolder145.Invoke(column, StringTable2.GetString(232424))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(232424))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(271514))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140068), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140072) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(174947))
-        SlotHolder145.Invoke(column, StringTable2.GetString(174947))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(174947))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(12258))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140076), DevExpress.Data.UnboundColumnType))
         Dim mainView, view, masterView As GridView
@@ -56,13 +56,13 @@ Partial Public Class frmSupplier
         End If
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53461))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53461))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53461))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(67197))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140092), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140096) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53476))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53476))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53476))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(68393))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140100), DevExpress.Data.UnboundColumnType))
         ' Same mode check as the earlier column, but it reads its own stored value, so each column
@@ -75,13 +75,13 @@ Partial Public Class frmSupplier
         End If
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53512))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53512))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53512))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44533))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140116), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140120) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(68412))
-        SlotHolder145.Invoke(column, StringTable2.GetString(68412))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(68412))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44430))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140124), DevExpress.Data.UnboundColumnType))
         ' Each mode-dependent column reads its own stored comparison value, so changing one does
@@ -94,13 +94,13 @@ Partial Public Class frmSupplier
         End If
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53590))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53590))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53590))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44375))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140140), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140144) <> 0)
 
         column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53628))
-        SlotHolder145.Invoke(column, StringTable2.GetString(53628))
+        ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53628))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44755))
         ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140148), DevExpress.Data.UnboundColumnType))
         ' This is the last mode-dependent column; it follows the same 0/1 comparison as the
@@ -114,44 +114,44 @@ Partial Public Class frmSupplier
 
         ' The settings below go to the view returned for BodyGridControl, while the font and
         ' layout settings that follow go to BodyMasterView1.
-        mainView = GridViewDirectCaster.CastToGridView(Holder32.Invoke(BodyGridControl))
-        SlotHolder068.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140164)))
+        mainView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(BodyGridControl))
+        DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140164)))
         view = mainView
         DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(140168) <> 0)
-        Holder006.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(140172) <> 0)
+        GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(140172) <> 0)
         SupplierHolder.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(140176) <> 0)
         TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(140180) <> 0)
-        view = GridHolder4.Grid
+        view = SharedGridViewHolder.Grid
 
         masterView = BodyMasterView1
         ' Every font in this method takes its family from string 538, so changing that one entry
         ' changes all of them. Only this call and the next two also take a stored FontStyle.
-        Holder032.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140184), CType(ResourceReader.ReadInt32(140188), FontStyle)))
+        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140184), CType(ResourceReader.ReadInt32(140188), FontStyle)))
         AutoWidthSetter.Invoke(masterView, ResourceReader.ReadInt32(140192))
         ImportReader.Invoke(masterView, ResourceReader.ReadInt32(140196))
-        Holder032.Invoke(Holder079.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140200), CType(ResourceReader.ReadInt32(140204), FontStyle)))
-        Holder032.Invoke(Holder121.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140208), CType(ResourceReader.ReadInt32(140212), FontStyle)))
+        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140200), CType(ResourceReader.ReadInt32(140204), FontStyle)))
+        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140208), CType(ResourceReader.ReadInt32(140212), FontStyle)))
         ' This call and the next two pass only family and size, with no stored style.
-        Holder032.Invoke(ChequeHolder2.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140216)))
-        Holder032.Invoke(Holder1002.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140220)))
+        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140216)))
+        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140220)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140224)))
         WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140228) <> 0)
         ' The WordWrap value is cast without a range check, like the other enum casts here.
-        TaxHolder.Invoke(ProtectedSelfHolder125.Invoke(Holder102.Invoke(InstanceHolder092.Invoke(masterView))), CType(ResourceReader.ReadInt32(140232), WordWrap))
+        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), CType(ResourceReader.ReadInt32(140232), WordWrap))
         ' The stored integer is cast straight to DefaultBoolean, not compared with zero like the
         ' nearby flags, so it must hold a defined DefaultBoolean member.
         PagerHolder.Invoke(DepartmentHolder.Invoke(masterView), CType(ResourceReader.ReadInt32(140236), DefaultBoolean))
         ' Same rule as above: this value is a DefaultBoolean member, not a 0/1 flag.
-        InstanceHolder138.Invoke(DepartmentHolder.Invoke(masterView), CType(ResourceReader.ReadInt32(140240), DefaultBoolean))
+        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(masterView), CType(ResourceReader.ReadInt32(140240), DefaultBoolean))
         TernHolder.Invoke(DepartmentHolder.Invoke(masterView), ResourceReader.ReadInt32(140244) <> 0)
-        ProtectedSelfHolder084.Invoke(masterView, CType(ResourceReader.ReadInt32(140248), DrawFocusRectStyle))
-        ProtectedSelfHolder011.Invoke(BarcodeScanner.Invoke(Holder096.Invoke(InstanceHolder092.Invoke(masterView))), ResourceReader.ReadInt32(140252) <> 0)
-        Holder094.Invoke(QuailHolder.Invoke(masterView), ResourceReader.ReadInt32(140256) <> 0)
+        FocusRectStyleSetter.Invoke(masterView, CType(ResourceReader.ReadInt32(140248), DrawFocusRectStyle))
+        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), ResourceReader.ReadInt32(140252) <> 0)
+        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(masterView), ResourceReader.ReadInt32(140256) <> 0)
         YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140260) <> 0)
         ' The GroupFooterShowMode value is cast unchecked, so a stored number must match a member
         ' of that enum.
-        Holder055.Invoke(ProtectedSelfHolder123.Invoke(masterView), CType(ResourceReader.ReadInt32(140264), GroupFooterShowMode))
-        masterView = GridHolder4.Grid
+        GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(masterView), CType(ResourceReader.ReadInt32(140264), GroupFooterShowMode))
+        masterView = SharedGridViewHolder.Grid
     End Sub
 
 End Class

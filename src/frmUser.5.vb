@@ -7,7 +7,7 @@ Partial Public Class frmUser
         Dim newId As Integer
         Dim sqlParts() As String
         If _isEditing Then
-            newId = CInt(Holder077.Invoke(_dataBase, StringTable2.GetString(279671)))
+            newId = CInt(NewPrimaryKeyGetter.Invoke(_dataBase, StringTable2.GetString(279671)))
             sqlParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(143824))
             sqlParts(ResourceReader.ReadInt32(143828)) = StringTable2.GetString(279768)
             sqlParts(ResourceReader.ReadInt32(143832)) = SelfHolder007.Run(newId)
@@ -18,11 +18,11 @@ Partial Public Class frmUser
             sqlParts(ResourceReader.ReadInt32(143852)) = StringTable2.GetString(22544)
             sqlParts(ResourceReader.ReadInt32(143856)) = Holder045.Invoke(txtFullName).Replace("'", "''")
             sqlParts(ResourceReader.ReadInt32(143860)) = StringTable2.GetString(22544)
-            sqlParts(ResourceReader.ReadInt32(143864)) = InstanceHolder048.Run(GetCheckedByte(chkActive))
+            sqlParts(ResourceReader.ReadInt32(143864)) = FlagTextConverter.Invoke(GetCheckedByte(chkActive))
             sqlParts(ResourceReader.ReadInt32(143868)) = StringTable2.GetString(22544)
-            sqlParts(ResourceReader.ReadInt32(143872)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143876), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143872)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143876), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143880)) = StringTable2.GetString(22544)
-            sqlParts(ResourceReader.ReadInt32(143884)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143888), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143884)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143888), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143892)) = StringTable2.GetString(22544)
             sqlParts(ResourceReader.ReadInt32(143896)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
             sqlParts(ResourceReader.ReadInt32(143900)) = StringTable2.GetString(22676)
@@ -38,9 +38,9 @@ Partial Public Class frmUser
             sqlParts(ResourceReader.ReadInt32(143932)) = StringTable2.GetString(280122)
             sqlParts(ResourceReader.ReadInt32(143936)) = Holder045.Invoke(txtFullName).Replace("'", "''")
             sqlParts(ResourceReader.ReadInt32(143940)) = StringTable2.GetString(280163)
-            sqlParts(ResourceReader.ReadInt32(143944)) = InstanceHolder048.Run(GetCheckedByte(chkActive))
+            sqlParts(ResourceReader.ReadInt32(143944)) = FlagTextConverter.Invoke(GetCheckedByte(chkActive))
             sqlParts(ResourceReader.ReadInt32(143948)) = StringTable2.GetString(61327)
-            sqlParts(ResourceReader.ReadInt32(143952)) = InstanceHolder093.Run(InstanceHolder070.Run(SlotHolder017.Run(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143956), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143952)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143956), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143960)) = StringTable2.GetString(61368)
             sqlParts(ResourceReader.ReadInt32(143964)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
             sqlParts(ResourceReader.ReadInt32(143968)) = StringTable2.GetString(280190)
@@ -50,13 +50,13 @@ Partial Public Class frmUser
         End If
         If ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText) Then
             Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SavedMessage)
-            SelfHolder089.Run()
+            PendingEventsProcessor.Execute()
         End If
         PageLayout.Invoke(Holder41.Invoke(grdUsers))
         SaveUser(ResourceReader.ReadInt32(143980) <> 0)
         SetControlsEnabled(ResourceReader.ReadInt32(143984) <> 0)
         Holder029.Invoke(chkActive, ResourceReader.ReadInt32(143988) <> 0)
-        SlotHolder052.Invoke(chkActive, ResourceReader.ReadInt32(143992) <> 0)
+        ControlVisibilitySetter.Invoke(chkActive, ResourceReader.ReadInt32(143992) <> 0)
     End Sub
 
     Private Function GetCheckedByte(ByRef checkBox As CheckBox) As Byte
@@ -108,7 +108,7 @@ Partial Public Class frmUser
             Holder029.Invoke(txtUserName, ResourceReader.ReadInt32(144096) <> 0)
             Holder029.Invoke(txtPassword, ResourceReader.ReadInt32(144100) <> 0)
             Holder029.Invoke(txtFullName, ResourceReader.ReadInt32(144104) <> 0)
-            SlotHolder052.Invoke(chkActive, ResourceReader.ReadInt32(144108) <> 0)
+            ControlVisibilitySetter.Invoke(chkActive, ResourceReader.ReadInt32(144108) <> 0)
             Holder029.Invoke(chkActive, ResourceReader.ReadInt32(144112) <> 0)
         Else
             Holder029.Invoke(txtUserName, ResourceReader.ReadInt32(144116) <> 0)

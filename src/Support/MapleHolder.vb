@@ -1,10 +1,10 @@
 Namespace Global.Support
 Friend NotInheritable Class MapleHolder
     ''' <summary>
-    ''' The selection colour of a grid's row headers, the one SelfHolder082 gives the other grids.
+    ''' The selection colour of a grid's row headers, the one SelectionColorGetter gives the other grids.
     ''' </summary>
     Friend Shared Function Evaluate() As Color
-        Return SelfHolder082.Create()
+        Return SelectionColorGetter.Create()
     End Function
 End Class
 End Namespace

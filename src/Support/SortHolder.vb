@@ -2,10 +2,10 @@ Namespace Global.Support
 Friend NotInheritable Class SortHolder
     ''' <summary>
     ''' Lays out the window again after its grid got new data and columns, as
-    ''' ProtectedSelfHolder103 does at the same point of the received list.
+    ''' WindowLayoutRefresher does at the same point of the received list.
     ''' </summary>
     Friend Shared Sub Run(ByVal window As Form)
-        ProtectedSelfHolder103.Invoke(window)
+        WindowLayoutRefresher.Invoke(window)
     End Sub
 End Class
 End Namespace

@@ -29,16 +29,16 @@ Namespace Global.Support
             Dim entrada_al_mes As String = ""
             ' All three numbers come from the same formatted string of fecha, so the parts always
             ' describe one date.
-            Dim dia_inicial As Integer = Holder48.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144664)))
-            Dim dia_final As Integer = Holder48.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144668), ResourceReader.ReadInt32(144672)))
+            Dim dia_inicial As Integer = TextToIntegerConverter.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144664)))
+            Dim dia_final As Integer = TextToIntegerConverter.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144668), ResourceReader.ReadInt32(144672)))
             Dim semana_actual As Integer
-            Dim extras As Integer = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144676)))
+            Dim extras As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144676)))
             Dim matriz As String()
             ' The two branches differ only in the last slot and in the separator before it. Above
             ' the bound, that slot shows extras minus an adjustment, and entry 40116 replaces
             ' 40113.
             If extras > ResourceReader.ReadInt32(144680) Then
-                semana_actual = Holder48.Invoke(SelfHolder007.Invoke(extras - ResourceReader.ReadInt32(144684)))
+                semana_actual = TextToIntegerConverter.Invoke(SelfHolder007.Invoke(extras - ResourceReader.ReadInt32(144684)))
                 matriz = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(144688))
                 matriz(ResourceReader.ReadInt32(144692)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), SelfHolder007.Invoke(dia_final)), ResourceReader.ReadInt32(144696))
                 matriz(ResourceReader.ReadInt32(144700)) = StringTable2.GetString(40113)
@@ -64,9 +64,9 @@ Namespace Global.Support
         ''' </summary>
         Function FormatDateShort(ByVal fecha As Date) As String
             Dim entrada_al_mes As String = ""
-            Dim dia_inicial As Integer = Holder48.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144760)))
-            Dim dia_final As Integer = Holder48.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144764), ResourceReader.ReadInt32(144768)))
-            Dim extras As Integer = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144772)))
+            Dim dia_inicial As Integer = TextToIntegerConverter.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144760)))
+            Dim dia_final As Integer = TextToIntegerConverter.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144764), ResourceReader.ReadInt32(144768)))
+            Dim extras As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144772)))
             Dim matriz As String() = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(144776))
             matriz(ResourceReader.ReadInt32(144780)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), SelfHolder007.Invoke(dia_final)), ResourceReader.ReadInt32(144784))
             matriz(ResourceReader.ReadInt32(144788)) = StringTable2.GetString(40113)
@@ -80,7 +80,7 @@ Namespace Global.Support
         Function GetCurrentSecondText() As String
             ' The current time is read once, so the comparison and the formatted result use the
             ' same reading.
-            Dim dia As Integer = Holder48.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(WalnutHolder.Invoke()), StringTable2.GetString(19164)), ResourceReader.ReadInt32(144812)))
+            Dim dia As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(WalnutHolder.Invoke()), StringTable2.GetString(19164)), ResourceReader.ReadInt32(144812)))
             ' Values below the bound are shifted by a fixed amount before formatting. The shift
             ' does not apply at or above the bound.
             If dia < ResourceReader.ReadInt32(144816) Then
@@ -138,7 +138,7 @@ Namespace Global.Support
                 If condicion Then
                     ' Both sides are masked to 32 bits as Long, so this is an unsigned comparison.
                     ' A negative result from the search compares as a large positive number.
-                    encontrado = (CLng(SlotHolder010.Invoke(gestion, StringTable2.GetString(3425), CType(ResourceReader.ReadInt32(144924), CompareMethod))) And &HFFFFFFFFL) > (CLng(ResourceReader.ReadInt32(144928)) And &HFFFFFFFFL)
+                    encontrado = (CLng(TextPositionFinder.Invoke(gestion, StringTable2.GetString(3425), CType(ResourceReader.ReadInt32(144924), CompareMethod))) And &HFFFFFFFFL) > (CLng(ResourceReader.ReadInt32(144928)) And &HFFFFFFFFL)
                     If encontrado Then
                         val = ResourceReader.ReadInt32(144932) <> 0
                     End If
@@ -160,14 +160,14 @@ Namespace Global.Support
             If bisiesto Then
                 Return ResourceReader.ReadInt32(144964) <> 0
             Else
-                bisiesto = If(ProtectedSelfHolder054.Execute(StringTable2.GetString(283650), SelfHolder007.Invoke(mes)), 1, 0) = ResourceReader.ReadInt32(144968)
+                bisiesto = If(TextContainsChecker.Execute(StringTable2.GetString(283650), SelfHolder007.Invoke(mes)), 1, 0) = ResourceReader.ReadInt32(144968)
                 If bisiesto Then
                     val = ResourceReader.ReadInt32(144972) <> 0
                 Else
                     Dim primero As Integer
                     ' OrElse short-circuits here. gestion is searched only when the mes check
                     ' equals the configured value.
-                    If SlotHolder047.Invoke(mes) <> ResourceReader.ReadInt32(144976) OrElse Not ProtectedSelfHolder054.Execute(gestion, StringTable2.GetString(3425)) Then
+                    If IntegerPartReader.Invoke(mes) <> ResourceReader.ReadInt32(144976) OrElse Not TextContainsChecker.Execute(gestion, StringTable2.GetString(3425)) Then
                         primero = ResourceReader.ReadInt32(144980)
                     Else
                         primero = ResourceReader.ReadInt32(144984)
@@ -179,7 +179,7 @@ Namespace Global.Support
                         Dim segundo As Integer
                         ' As above, ReportExporter.Execute(gestion) is evaluated only when the mes
                         ' check matches.
-                        If SlotHolder047.Invoke(mes) <> ResourceReader.ReadInt32(144992) OrElse ReportExporter.Execute(gestion) <= ResourceReader.ReadInt32(144996) Then
+                        If IntegerPartReader.Invoke(mes) <> ResourceReader.ReadInt32(144992) OrElse ReportExporter.Execute(gestion) <= ResourceReader.ReadInt32(144996) Then
                             segundo = ResourceReader.ReadInt32(145000)
                         Else
                             segundo = ResourceReader.ReadInt32(145004)
@@ -238,16 +238,16 @@ Namespace Global.Support
 
         Sub TryReleaseObject(ByVal texto As Object)
             Try
-                ' Holder38 runs in Finally, so it runs after either the normal path or the error
+                ' GarbageCollectionRunner runs in Finally, so it runs after either the normal path or the error
                 ' path.
-                Dim v As Integer = SharedHolder088.Invoke(LedgerHolder.Invoke(texto))
+                Dim v As Integer = ComObjectReleaser.Invoke(LedgerHolder.Invoke(texto))
                 texto = PayloadHolder.Payload
             Catch exception As Exception
                 NavigationBar.Invoke(exception)
                 texto = PayloadHolder.Payload
                 FilterPanel.Invoke()
             Finally
-                Holder38.Invoke()
+                GarbageCollectionRunner.Invoke()
             End Try
         End Sub
 
@@ -302,12 +302,12 @@ Namespace Global.Support
             Unidades(ResourceReader.ReadInt32(145164)) = StringTable2.GetString(283832)
             ' The same separator entry 3425 is used in IsDelimitedMatch and IsNumericValue. Only
             ' text that passes this test is split into integer and decimal parts.
-            condicion = If(SlotHolder010.Invoke(Numero_original, StringTable2.GetString(3425), CType(ResourceReader.ReadInt32(145168), CompareMethod)) = ResourceReader.ReadInt32(145172), 1, 0) = ResourceReader.ReadInt32(145176)
+            condicion = If(TextPositionFinder.Invoke(Numero_original, StringTable2.GetString(3425), CType(ResourceReader.ReadInt32(145168), CompareMethod)) = ResourceReader.ReadInt32(145172), 1, 0) = ResourceReader.ReadInt32(145176)
             If condicion Then
                 partes = UnitsOfMeasure.Invoke(Numero_original, StringTable2.GetString(3425), ResourceReader.ReadInt32(145180), CType(ResourceReader.ReadInt32(145184), CompareMethod))
                 argumentos = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(145188))
                 argumentos(ResourceReader.ReadInt32(145192)) = ResourceReader.ReadInt32(145196)
-                entero = StaffRoster.Invoke(SharedHolder124.Invoke(DispatchHolder.Invoke(partes, argumentos, NameList.Names)))
+                entero = StaffRoster.Invoke(ObjectToDoubleConverter.Invoke(DispatchHolder.Invoke(partes, argumentos, NameList.Names)))
                 argumentos = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(145200))
                 argumentos(ResourceReader.ReadInt32(145204)) = ResourceReader.ReadInt32(145208)
                 decimales = SharedHolder062.Invoke(DispatchHolder.Invoke(partes, argumentos, NameList.Names))
@@ -327,7 +327,7 @@ Namespace Global.Support
                     If condicion Then
                         ' The suffix index tope - posicion shrinks as posicion advances, so the
                         ' leftmost digit gets the highest Unidades entry.
-                        completo = InstanceHolder095.Invoke(completo, DigitToWord(SlotHolder037.Invoke(DateCalculator.Invoke(entero, posicion, ResourceReader.ReadInt32(145248)))), Unidades(tope - posicion))
+                        completo = InstanceHolder095.Invoke(completo, DigitToWord(ByteParser.Invoke(DateCalculator.Invoke(entero, posicion, ResourceReader.ReadInt32(145248)))), Unidades(tope - posicion))
                     End If
                 Next
                 completo = DayHolder.Invoke(completo, StringTable2.GetString(283832))
@@ -338,7 +338,7 @@ Namespace Global.Support
             For posicion = CByte(ResourceReader.ReadInt32(145260)) To CByte(EmptyStringCheck.Invoke(entero)) Step CByte(ResourceReader.ReadInt32(145284))
                 condicion = If(DoubleConverter.Invoke(DateCalculator.Invoke(entero, posicion, ResourceReader.ReadInt32(145264))) = ResourceReader.ReadDouble(145268), 1, 0) = ResourceReader.ReadInt32(145276)
                 If condicion Then
-                    completo = InstanceHolder095.Invoke(completo, DigitToWord(SlotHolder037.Invoke(DateCalculator.Invoke(entero, posicion, ResourceReader.ReadInt32(145280)))), Unidades(EmptyStringCheck.Invoke(entero) - posicion))
+                    completo = InstanceHolder095.Invoke(completo, DigitToWord(ByteParser.Invoke(DateCalculator.Invoke(entero, posicion, ResourceReader.ReadInt32(145280)))), Unidades(EmptyStringCheck.Invoke(entero) - posicion))
                 End If
             Next
             ' The first test uses And, not AndAlso, so both sides are always evaluated.
@@ -353,12 +353,12 @@ Namespace Global.Support
                 ' the positional loop, like the integer part.
                 resultado = EmptyStringCheck.Invoke(decimales) = ResourceReader.ReadInt32(145324)
                 If resultado Then
-                    entrada_decimal = InstanceHolder095.Invoke(entrada_decimal, DigitToWord(SlotHolder037.Invoke(DateCalculator.Invoke(decimales, ResourceReader.ReadInt32(145328), ResourceReader.ReadInt32(145332)))), StringTable2.GetString(283791))
+                    entrada_decimal = InstanceHolder095.Invoke(entrada_decimal, DigitToWord(ByteParser.Invoke(DateCalculator.Invoke(decimales, ResourceReader.ReadInt32(145328), ResourceReader.ReadInt32(145332)))), StringTable2.GetString(283791))
                 Else
                     For posicion = CByte(ResourceReader.ReadInt32(145336)) To CByte(EmptyStringCheck.Invoke(decimales)) Step CByte(ResourceReader.ReadInt32(145360))
                         resultado = If(DoubleConverter.Invoke(DateCalculator.Invoke(decimales, posicion, ResourceReader.ReadInt32(145340))) = ResourceReader.ReadDouble(145344), 1, 0) = ResourceReader.ReadInt32(145352)
                         If resultado Then
-                            entrada_decimal = InstanceHolder095.Invoke(entrada_decimal, DigitToWord(SlotHolder037.Invoke(DateCalculator.Invoke(decimales, posicion, ResourceReader.ReadInt32(145356)))), Unidades(EmptyStringCheck.Invoke(decimales) - posicion))
+                            entrada_decimal = InstanceHolder095.Invoke(entrada_decimal, DigitToWord(ByteParser.Invoke(DateCalculator.Invoke(decimales, posicion, ResourceReader.ReadInt32(145356)))), Unidades(EmptyStringCheck.Invoke(decimales) - posicion))
                         End If
                     Next
                 End If
@@ -429,7 +429,7 @@ Namespace Global.Support
             ' Every matching language is passed to LanguageSwitcher, because the loop does not
             ' stop at the first match.
             For Each lang As InputLanguage In SignatureCheck.Invoke()
-                If ProtectedSelfHolder054.Execute(InstanceHolder100.Execute(DragDropHandler.Execute(lang)), StringTable2.GetString(284085)) Then
+                If TextContainsChecker.Execute(CultureNameReader.Execute(DragDropHandler.Execute(lang)), StringTable2.GetString(284085)) Then
                     LanguageSwitcher.Invoke(lang)
                 End If
             Next
@@ -439,7 +439,7 @@ Namespace Global.Support
             ' This is identical to ClearInputLanguages except for the string entry the language is
             ' matched against.
             For Each lang As InputLanguage In SignatureCheck.Invoke()
-                If ProtectedSelfHolder054.Execute(InstanceHolder100.Execute(DragDropHandler.Execute(lang)), StringTable2.GetString(284090)) Then
+                If TextContainsChecker.Execute(CultureNameReader.Execute(DragDropHandler.Execute(lang)), StringTable2.GetString(284090)) Then
                     LanguageSwitcher.Invoke(lang)
                 End If
             Next
@@ -447,17 +447,17 @@ Namespace Global.Support
 
         Function FormatDateDifference(ByVal fecha As Date, ByVal fecha2 As Date) As String
             Dim dias As Integer
-            Dim meses As Integer = CInt(SharedHolder089.Invoke(StringTable2.GetString(284095), fecha, fecha2, CType(ResourceReader.ReadInt32(145452), FirstDayOfWeek), CType(ResourceReader.ReadInt32(145456), FirstWeekOfYear)))
+            Dim meses As Integer = CInt(DateIntervalCounter.Invoke(StringTable2.GetString(284095), fecha, fecha2, CType(ResourceReader.ReadInt32(145452), FirstDayOfWeek), CType(ResourceReader.ReadInt32(145456), FirstWeekOfYear)))
             ' dias is measured from fecha shifted by meses units, so it counts only what remains
             ' after the first difference.
-            dias = CInt(SharedHolder089.Invoke(StringTable2.GetString(284098), RefundHolder2.Invoke(StringTable2.GetString(284098), meses, fecha), fecha2, CType(ResourceReader.ReadInt32(145460), FirstDayOfWeek), CType(ResourceReader.ReadInt32(145464), FirstWeekOfYear)))
+            dias = CInt(DateIntervalCounter.Invoke(StringTable2.GetString(284098), DateAdder.Invoke(StringTable2.GetString(284098), meses, fecha), fecha2, CType(ResourceReader.ReadInt32(145460), FirstDayOfWeek), CType(ResourceReader.ReadInt32(145464), FirstWeekOfYear)))
             Return InstanceHolder095.Invoke(StringTable2.GetString(284101), SelfHolder007.Invoke(dias), StringTable2.GetString(284116))
         End Function
 
         Function FormatDayDifference(ByVal fecha As Date, ByVal fecha2 As Date) As String
             Dim entrada_dia As Integer
             ' The dates are passed as (fecha2, fecha), the reverse of the parameter order.
-            Dim resultado As TimeSpan = SelfHolder055.Invoke(fecha2, fecha)
+            Dim resultado As TimeSpan = DateDifferenceCalculator.Invoke(fecha2, fecha)
             entrada_dia = LicenseHolder.Invoke(resultado)
             Return InstanceHolder095.Invoke(StringTable2.GetString(284101), SelfHolder007.Invoke(entrada_dia), StringTable2.GetString(284116))
         End Function
@@ -465,8 +465,8 @@ Namespace Global.Support
         Function FormatMonthName(ByVal fecha As Date) As String
             ' The format info comes from a culture named by a fixed entry, not the current thread
             ' culture, so month text does not vary with machine settings.
-            Dim format As DateTimeFormatInfo = Holder047.Execute(Holder09.Invoke(StringTable2.GetString(284127)))
-            Return InstanceHolder095.Invoke(StringTable2.GetString(284138), SlotHolder022.Invoke(fecha, StringTable2.GetString(284141), format), StringTable2.GetString(284138))
+            Dim format As DateTimeFormatInfo = DateTimeFormatGetter.Execute(CultureFactory.Invoke(StringTable2.GetString(284127)))
+            Return InstanceHolder095.Invoke(StringTable2.GetString(284138), DateTextFormatter.Invoke(fecha, StringTable2.GetString(284141), format), StringTable2.GetString(284138))
         End Function
 
         Function CanOpenFile(ByVal path As String) As Boolean

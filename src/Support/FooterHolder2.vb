@@ -1,9 +1,0 @@
-Imports BelriRia
-Namespace Global.Support
-Friend NotInheritable Class FooterHolder2
-    ''' <summary>
-    ''' One footer for the whole assembly; Nothing until assigned, no locking.
-    ''' </summary>
-    Friend Shared Footer As DataDynamics.ActiveReports.PageFooter
-End Class
-End Namespace

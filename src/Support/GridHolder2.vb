@@ -1,8 +1,0 @@
-Namespace Global.Support
-Friend NotInheritable Class GridHolder2
-    ''' <summary>
-    ''' A grid shared between windows; Nothing until the program sets one.
-    ''' </summary>
-    Friend Shared Value As DataGridView
-End Class
-End Namespace

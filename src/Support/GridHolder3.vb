@@ -1,8 +1,0 @@
-Namespace Global.Support
-Friend NotInheritable Class GridHolder3
-    ''' <summary>
-    ''' A grid shared between windows; Nothing until the program sets one.
-    ''' </summary>
-    Friend Shared Grid As DevComponents.DotNetBar.Controls.DataGridViewX
-End Class
-End Namespace
