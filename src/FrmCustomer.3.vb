@@ -60,9 +60,9 @@ Partial Public Class frmCustomer
         Try
             ' The connection is shared through DatabaseModule, so ConnectionOpener runs only when its
             ' state read matches the configured value.
-            condition = YewHolder.Run(DatabaseModule.Connection) = ResourceReader.ReadInt32(36980)
+            condition = ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(36980)
             If condition Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-            DatabaseModule.Command = JuniperHolder.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
+            DatabaseModule.Command = ConnectionCommandFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
             rs = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             dt = DataTableFactory.Invoke()
             PasswordPolicy.Run(dt, rs)
@@ -70,7 +70,7 @@ Partial Public Class frmCustomer
             Dim countLabel As Label = lblCount
             Dim prefix As String = StringTable2.GetString(29531)
             count = DiscountRules.Run(CommentHolder.Run(dt))
-            ModuleHolder.Run(countLabel, InstanceHolder095.Invoke(prefix, ValueFormatter.Invoke(count, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
+            ControlTextWriter.Invoke(countLabel, InstanceHolder095.Invoke(prefix, ValueFormatter.Invoke(count, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             ResourceDisposer.Invoke(dt)
             gridView = gvElgants
             ' This runs after GridBinder so the columns looked up by index and by name come from
@@ -92,7 +92,7 @@ Partial Public Class frmCustomer
             gridView = SharedGridViewHolder.Grid
         Catch ex As Exception
             If rs IsNot Nothing AndAlso Not rs.IsClosed Then ReaderCloser.Invoke(rs)
-            Dim result As DialogResult = CashDrawerLog.Invoke(ConsignmentHolder.Run(ex))
+            Dim result As DialogResult = CashDrawerLog.Invoke(ExceptionMessageReader.Invoke(ex))
         End Try
         ' This sits outside the Try, so it also runs after a failed load once the error has been
         ' handled.

@@ -42,7 +42,7 @@ Partial Public Class arCashReceiptTax5x9
 
         ' The test is strictly greater than, so an index equal to the limit still takes the Else
         ' branch.
-        If _fetchIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Current.Rows) Then
+        If _fetchIndex > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Current.Rows) Then
             Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(149812) <> 0)
         Else
             Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(149816) <> 0)
@@ -64,18 +64,18 @@ Partial Public Class arCashReceiptTax5x9
     ''' changed only for one printer mode.
     ''' </summary>
     Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
-        Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.GetPageSettings(Me)
-        Support.FlightHolder.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149836)))
-        Support.CreditNotes.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149840)))
-        Support.CassiaHolder.SetValue(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149844)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.GetMargins(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149848)))
+        Dim settings As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149836)))
+        Support.CreditNotes.SetValue(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149840)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149844)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149848)))
         ' PrinterMode is read once here, so a change to it during this call has no effect until
         ' the next time page settings are applied.
         Dim printerMode As Integer = Support.AppFlags.PrinterMode
         If printerMode = Support.ResourceReader.ReadInt32(149852) Then
             Support.ContextMenu.SetValue(settings, Support.ResourceReader.ReadInt32(149856))
-            Support.PaperKindSetter.Invoke(Support.VervainHolder.GetPageSettings(Me), Support.ResourceReader.ReadInt32(149860))
-            Support.ZephyrHolder.SetValue(settings, Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149864)))
+            Support.PaperKindSetter.Invoke(Support.PageSettingsGetter.Invoke(Me), Support.ResourceReader.ReadInt32(149860))
+            Support.PaperHeightSetter.Invoke(settings, Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149864)))
             Support.PaperWidthSetter.Invoke(settings, Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149868)))
         End If
         settings = Support.PageSettingsHolder.PageSettings

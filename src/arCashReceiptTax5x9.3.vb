@@ -56,7 +56,7 @@ Partial Public Class arCashReceiptTax5x9
             ProtectedSelfHolder040.Apply(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Apply(txtTotal)))))
             blnResult = BoolConverter.Apply(detailForm.chkShowComment)
             If blnResult Then
-                ProtectedSelfHolder040.Apply(txtComment, DayHolder.Invoke("", SelfHolder042.Apply(PolicyHolder.Invoke(Holder045.Apply(detailForm.txtComment), StringTable2.GetString(232), ""))))
+                ProtectedSelfHolder040.Apply(txtComment, DayHolder.Invoke("", SelfHolder042.Apply(TextReplacer.Invoke(Holder045.Apply(detailForm.txtComment), StringTable2.GetString(232), ""))))
             Else
                 ProtectedSelfHolder040.Apply(txtComment, "")
             End If
@@ -71,7 +71,7 @@ Partial Public Class arCashReceiptTax5x9
             ProtectedSelfHolder040.Apply(txtRemarks, "")
             blnResult = BoolConverter.Apply(detailForm.chkShowComment)
             If blnResult Then
-                ProtectedSelfHolder040.Apply(txtComment, DayHolder.Invoke("", SelfHolder042.Apply(PolicyHolder.Invoke(Holder045.Apply(detailForm.txtComment), StringTable2.GetString(232), ""))))
+                ProtectedSelfHolder040.Apply(txtComment, DayHolder.Invoke("", SelfHolder042.Apply(TextReplacer.Invoke(Holder045.Apply(detailForm.txtComment), StringTable2.GetString(232), ""))))
             Else
                 ProtectedSelfHolder040.Apply(txtComment, "")
             End If

@@ -85,7 +85,7 @@ Partial Public Class arCashReceiptTaxA4
         ' The comparison is strictly greater-than, so a counter equal to the limit takes the Else
         ' branch. The limit is read again on every fetch, so a change to the rows of the active
         ' document during a run moves the cut-off.
-        If _cashReceiptId > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.ReceiptData.Rows) Then
+        If _cashReceiptId > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.ReceiptData.Rows) Then
             ' The two branches differ only in which stored value feeds the flag. Any nonzero value
             ' gives True and zero gives False.
             Support.FetchEofSetter.Invoke(eArgs, Support.ResourceReader.ReadInt32(153580) <> 0)

@@ -215,7 +215,7 @@ Partial Public Class arCashReceiptTaxA4
         ProtectedSelfHolder040.Invoke(DocumentNumber, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.Current.DocumentNumber)))
         ' The barcode takes its value from the DocumentNumber text box, so it has to follow
         ' the assignment of that box's text.
-        ClosingHolder.Invoke(barDocumentNumber, TextConverter.Invoke(DocumentNumber))
+        LateBoundTextSetter.Invoke(barDocumentNumber, TextConverter.Invoke(DocumentNumber))
         Holder009.Invoke(lineTop, ResourceReader.ReadInt32(154324) <> 0)
         ' shpHeader's visibility is set again at the end of the method, and that last call
         ' decides the final state.

@@ -53,7 +53,7 @@ Partial Public Class arCashReceiptTaxA5
         _pageCount = _pageCount + Support.ResourceReader.ReadInt32(157076)
         ' The test is strict: a total equal to the limit still takes the Else branch, and only a
         ' total past it selects the first flag.
-        If _pageCount > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.Value) Then
+        If _pageCount > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Settings.Value) Then
             Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(157080) <> 0)
         Else
             Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(157084) <> 0)

@@ -53,7 +53,7 @@ Partial Public Class arCashReceiptTaxA5
 			ProtectedSelfHolder040.Invoke(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Execute(DoubleConverter.Execute(TextConverter.Invoke(txtTotal)))))
 			f = BoolConverter.Invoke(cashForm.chkRemarks)
 			If f Then
-				ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", SelfHolder042.Invoke(PolicyHolder.Execute(Holder045.Invoke(cashForm.txtRemarks), StringTable2.GetString(232), ""))))
+				ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", SelfHolder042.Invoke(TextReplacer.Invoke(Holder045.Invoke(cashForm.txtRemarks), StringTable2.GetString(232), ""))))
 			Else
 				ProtectedSelfHolder040.Invoke(txtRemarks, "")
 			End If
@@ -67,7 +67,7 @@ Partial Public Class arCashReceiptTaxA5
 			ProtectedSelfHolder040.Invoke(txtReference, "")
 			f = BoolConverter.Invoke(cashForm.chkRemarks)
 			If f Then
-				ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", SelfHolder042.Invoke(PolicyHolder.Execute(Holder045.Invoke(cashForm.txtRemarks), StringTable2.GetString(232), ""))))
+				ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", SelfHolder042.Invoke(TextReplacer.Invoke(Holder045.Invoke(cashForm.txtRemarks), StringTable2.GetString(232), ""))))
 			Else
 				ProtectedSelfHolder040.Invoke(txtRemarks, "")
 			End If

@@ -40,7 +40,7 @@ Partial Public Class arInvBillA4
         ' The limit is read from the active document's settings on every fetch, so a change there
         ' takes effect on the next record. Once the count passes the limit, one flag is passed to
         ' e; otherwise the other is.
-        If _fetchCount > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.RecordLimit) Then
+        If _fetchCount > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Settings.RecordLimit) Then
             Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(161892) <> 0)
         Else
             Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(161896) <> 0)
@@ -61,11 +61,11 @@ Partial Public Class arInvBillA4
     ''' Page settings are applied here at page start, before any fields are filled for the new page.
     ''' </summary>
     Private Sub ConfigurePage(sender As Object, e As System.EventArgs) Handles Me.PageStart
-        Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
-        Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161916)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161920)))
-        Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161924)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161928)))
+        Dim settings As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161916)))
+        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161920)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161924)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161928)))
         ' Orientation is set before the paper kind is chosen.
         Support.ContextMenu.Invoke(settings, CType(Support.ResourceReader.ReadInt32(161932), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only the values 0 and 1 choose a paper kind. Any other value leaves the paper kind as it

@@ -213,7 +213,7 @@ Partial Public Class arInvBillA4
         ProtectedSelfHolder040.Invoke(txtShowNo, SelfHolder042.Call(Holder045.Invoke(fre.txtShowNo)))
         ' Label40 gets the same show number as txtShowNo. Its Holder009 flag is set further down
         ' from ChkCloseSale.
-        ClosingHolder.Invoke(Label40, SelfHolder042.Call(Holder045.Invoke(fre.txtShowNo)))
+        LateBoundTextSetter.Invoke(Label40, SelfHolder042.Call(Holder045.Invoke(fre.txtShowNo)))
         ' The else branch clears TextBox26 explicitly. Without it, the box would keep text from an
         ' earlier formatting of this section.
         If SlotHolder078.Call(PloverHolder.Invoke(fre.dtpShowDate), ResourceReader.ReadInt32(162628), ResourceReader.ReadInt32(162632) <> 0) Then
@@ -248,7 +248,7 @@ Partial Public Class arInvBillA4
         ' Only the unchecked branch passes txtDayMetInvDisshow to Holder009. The checked branch
         ' leaves that control as it is.
         If BoolConverter.Invoke(fre.ChkDateInvoShowMet) Then
-            ProtectedSelfHolder040.Invoke(txtDayMetInvDis, DayHolder.Call(String.Empty, InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(fre.dtpInvoicesMetDisp)))), CType(ResourceReader.ReadInt32(162664), DateFormat))))
+            ProtectedSelfHolder040.Invoke(txtDayMetInvDis, DayHolder.Call(String.Empty, InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(DateTextConverter.Invoke(InstanceHolder115.Invoke(fre.dtpInvoicesMetDisp)))), CType(ResourceReader.ReadInt32(162664), DateFormat))))
             Holder009.Invoke(txtDayMetInvDis, ResourceReader.ReadInt32(162668) <> 0)
         Else
             Holder009.Invoke(txtDayMetInvDis, ResourceReader.ReadInt32(162672) <> 0)

@@ -236,9 +236,9 @@ Partial Public Class arQuotationA4
         ' CType does not range-check the integer read, so the stored value must be a member of
         ' DateFormat. The quotation and delivery dates pass through more conversions before
         ' formatting than the valid-until date does.
-        Support.ProtectedSelfHolder040.Apply(txtQuotationDate, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.ValueToDateConverter.Invoke(Support.SelfHolder042.Invoke(Support.GuaranteeHolder.Invoke(Support.InstanceHolder115.Apply(frm.dtpQuotationDate)))), CType(Support.ResourceReader.ReadInt32(169008), DateFormat))))
+        Support.ProtectedSelfHolder040.Apply(txtQuotationDate, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.ValueToDateConverter.Invoke(Support.SelfHolder042.Invoke(Support.DateTextConverter.Invoke(Support.InstanceHolder115.Apply(frm.dtpQuotationDate)))), CType(Support.ResourceReader.ReadInt32(169008), DateFormat))))
         Support.ProtectedSelfHolder040.Apply(txtValidUntil, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.InstanceHolder115.Apply(frm.dtpValidUntil), CType(Support.ResourceReader.ReadInt32(169012), DateFormat))))
-        Support.ProtectedSelfHolder040.Apply(txtDeliveryDate, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.ValueToDateConverter.Invoke(Support.SelfHolder042.Invoke(Support.GuaranteeHolder.Invoke(Support.InstanceHolder115.Apply(frm.dtpDeliveryDate)))), CType(Support.ResourceReader.ReadInt32(169016), DateFormat))))
+        Support.ProtectedSelfHolder040.Apply(txtDeliveryDate, Support.DayHolder.Invoke("", Support.InstanceHolder093.Invoke(Support.ValueToDateConverter.Invoke(Support.SelfHolder042.Invoke(Support.DateTextConverter.Invoke(Support.InstanceHolder115.Apply(frm.dtpDeliveryDate)))), CType(Support.ResourceReader.ReadInt32(169016), DateFormat))))
         Support.ProtectedSelfHolder040.Apply(txtNotes, Support.DayHolder.Invoke("", Support.Holder045.Apply(frm.txtNotes)))
 
         ' Each checkbox picks one of two stored flags for its control. The four pairs below follow

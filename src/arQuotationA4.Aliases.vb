@@ -7,7 +7,7 @@ Partial Public Class arQuotationA4
         Friend NotInheritable Class clsProduct
             Friend Shared ReadOnly Property intCompanyDetailRowCount As Integer
                 Get
-                    Return Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData)
+                    Return Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData)
                 End Get
             End Property
         End Class

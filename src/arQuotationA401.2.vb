@@ -31,7 +31,7 @@ Partial Public Class arQuotationA401
         If isChecked Then
             ProtectedSelfHolder040.Execute(txtTax, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171608)))), StringTable2.GetString(9062)))
         Else
-            ProtectedSelfHolder040.Execute(txtTax, SharedHolder062.Apply(DogwoodHolder.Apply(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171612))), StringTable2.GetString(10647))))
+            ProtectedSelfHolder040.Execute(txtTax, SharedHolder062.Apply(TextConcatenator.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171612))), StringTable2.GetString(10647))))
         End If
 
         ProtectedSelfHolder040.Execute(txtAmount, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171616)))), StringTable2.GetString(9062)))

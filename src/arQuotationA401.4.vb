@@ -232,11 +232,11 @@ Partial Public Class arQuotationA401
         ProtectedSelfHolder040.Run(txtFaxNumber, DayHolder.Invoke("", Holder045.Run(quotationForm.txtFax)))
 
         'Dates
-        ProtectedSelfHolder040.Run(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(172188), DateFormat))))
+        ProtectedSelfHolder040.Run(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Run(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(172188), DateFormat))))
         ' The order date goes straight to formatting, skipping the chain that the quotation and
         ' delivery dates pass through. Each of the three dates takes its own DateFormat value.
         ProtectedSelfHolder040.Run(txtOrderDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Run(quotationForm.dtpOrderDate), CType(ResourceReader.ReadInt32(172192), DateFormat))))
-        ProtectedSelfHolder040.Run(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Run(quotationForm.dtpDeliveryDate)))), CType(ResourceReader.ReadInt32(172196), DateFormat))))
+        ProtectedSelfHolder040.Run(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Run(quotationForm.dtpDeliveryDate)))), CType(ResourceReader.ReadInt32(172196), DateFormat))))
         ProtectedSelfHolder040.Run(txtTerms, DayHolder.Invoke("", Holder045.Run(quotationForm.txtTerms)))
 
         'Visibility

@@ -52,7 +52,7 @@ Partial Public Class arQuotationA401
 		' Records that push _pageIndex past the limit from RowLimit get one visibility flag and
 		' the rest get another. Both flags are read from resources, so the condition alone does
 		' not say which rows are shown.
-		If _pageIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Options.RowLimit) Then
+		If _pageIndex > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Options.RowLimit) Then
 			Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(171532) <> 0)
 		Else
 			Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(171536) <> 0)
@@ -60,13 +60,13 @@ Partial Public Class arQuotationA401
 	End Sub
 
 	Private Sub OnReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
-		Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
-		' Four values are applied through the GridHolder result of the same settings object, each
+		Dim settings As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
+		' Four values are applied through the PageMarginsReader result of the same settings object, each
 		' first going through InstanceHolder108.Convert.
-		Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171540)))
-		Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171544)))
-		Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171548)))
-		Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171552)))
+		Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171540)))
+		Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171544)))
+		Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171548)))
+		Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171552)))
 		Support.ContextMenu.Invoke(settings, Support.ResourceReader.ReadInt32(171556))
 		' Only PaperType results 0 and 1 call PaperKindSetter. Any other value skips it, so that
 		' setting keeps whatever it held when the report started.

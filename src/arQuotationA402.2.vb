@@ -58,7 +58,7 @@ Partial Public Class arQuotationA402
         ' The comparison is strict. The row that brings the counter exactly to the limit still
         ' takes the Else branch, and only the rows after it take the first branch. The limit is
         ' read from the active document's parameters on every fetch, so it is not cached.
-        If _quotationNo > KestrelHolder.GetLimit(ReportContext.ActiveDocument.Params.intPrintingA4_32LinesVersion) Then
+        If _quotationNo > RowCountReader.GetLimit(ReportContext.ActiveDocument.Params.intPrintingA4_32LinesVersion) Then
             ' The table value becomes a Boolean by comparison with zero, so any nonzero entry
             ' counts as True.
             FetchHelper.SetVisible(e, ConstantTable.GetValue(174816) <> 0)
@@ -72,12 +72,12 @@ Partial Public Class arQuotationA402
     ''' empties the report's text fields.
     ''' </summary>
     Private Sub OnReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
-        Dim c As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
+        Dim c As DataDynamics.ActiveReports.PageSettings = PageSettingsGetter.Invoke(Me)
         ' These margin values go through ConvertUnit before being applied.
-        FlightHolder.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174824)))
-        CreditNotes.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174828)))
-        CassiaHolder.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174832)))
-        BottomMarginSetter.Invoke(GridHolder.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174836)))
+        LeftMarginSetter.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174824)))
+        CreditNotes.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174828)))
+        TopMarginSetter.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174832)))
+        BottomMarginSetter.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174836)))
         Support.ContextMenu.Invoke(c, CType(ConstantTable.GetValue(174840), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only results 0 and 1 set a paper kind. Any other value leaves the paper size as it was
         ' before this handler ran, so a new tax mode needs its own Case here.

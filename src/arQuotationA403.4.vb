@@ -229,9 +229,9 @@ Partial Public Class arQuotationA403
         ProtectedSelfHolder040.Apply(txtFooter, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtFooterNote)))
 
         'Dates
-        ProtectedSelfHolder040.Apply(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(178712), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtQuotationDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Apply(quotationForm.dtpQuotationDate)))), CType(ResourceReader.ReadInt32(178712), DateFormat))))
         ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(quotationForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(178716), DateFormat))))
-        ProtectedSelfHolder040.Apply(txtValidityDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(quotationForm.dtpValidityDate)))), CType(ResourceReader.ReadInt32(178720), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtValidityDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Apply(quotationForm.dtpValidityDate)))), CType(ResourceReader.ReadInt32(178720), DateFormat))))
         ProtectedSelfHolder040.Apply(txtValidity, DayHolder.Invoke("", Holder045.Apply(quotationForm.txtValidity)))
 
         'Visibilite

@@ -5,7 +5,7 @@ Partial Public Class arQuotationA403
     ''' </summary>
     Private ReadOnly Property v_iDefRowsFooterInvoice As Integer
         Get
-            Return Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData) * Add_Five
+            Return Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.QuotationDetail.dgvData) * Add_Five
         End Get
     End Property
 

@@ -70,9 +70,9 @@ Partial Public Class arReceiptA4
         ' it.
         _intState += ResourceReader.ReadInt32(181676)
         ' The limit comes from the active document's NoOfLinesGrid setting through
-        ' KestrelHolder.GetLimit. The test is strict, so a count equal to the limit still takes
+        ' RowCountReader.GetLimit. The test is strict, so a count equal to the limit still takes
         ' the Else branch.
-        If _intState > KestrelHolder.GetLimit(ReportContext.ActiveDocument.sysDoc.NoOfLinesGrid) Then
+        If _intState > RowCountReader.GetLimit(ReportContext.ActiveDocument.sysDoc.NoOfLinesGrid) Then
             ' Both branches pass the same fetch arguments. Only the flag differs, and it is true
             ' when the value read is nonzero.
             FetchEofSetter.Invoke(eArgs, ResourceReader.ReadInt32(181680) <> 0)

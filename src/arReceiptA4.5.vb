@@ -204,7 +204,7 @@ Partial Public Class arReceiptA4
         ProtectedSelfHolder040.Invoke(Me.txtDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ' The description goes to both txtDescription and rtbDescription. Only rtbDescription's
         ' visibility is tied to chkShowDescription below.
-        ClosingHolder.Invoke(Me.rtbDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
+        LateBoundTextSetter.Invoke(Me.rtbDescription, SelfHolder042.Apply(Holder045.Invoke(invoice._remarkTextBox)))
         ProtectedSelfHolder040.Invoke(Me.txtCheckNumber, SelfHolder042.Apply(Holder045.Invoke(invoice.txtTypeNumber)))
         ' txtAmount is blanked explicitly when this check fails, so a value left from an earlier
         ' run is never printed.
@@ -225,7 +225,7 @@ Partial Public Class arReceiptA4
         ProtectedSelfHolder040.Invoke(Me.txtBankName, DayHolder.Apply("", Holder045.Invoke(invoice._bankComboBox)))
         ' The due date passes through more conversions than the invoice date on the next line
         ' before formatting. Each date uses its own configured DateFormat entry.
-        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoice.dtpDueDate)))), CType(ResourceReader.ReadInt32(182520), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(DateTextConverter.Invoke(InstanceHolder115.Invoke(invoice.dtpDueDate)))), CType(ResourceReader.ReadInt32(182520), DateFormat))))
         ProtectedSelfHolder040.Invoke(Me.txtInvDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(invoice.dtpInvoiceDate), CType(ResourceReader.ReadInt32(182524), DateFormat))))
         ProtectedSelfHolder040.Invoke(Me.txtPhone, DayHolder.Apply("", Holder045.Invoke(invoice.txtPhone)))
 

@@ -42,7 +42,7 @@ Partial Public Class arReceiptA401
                     If BoolConverter.Invoke(.chkShowPaymentTerms) Then
                         ' Payment terms print only when the screen's box is ticked; otherwise
                         ' the field is blanked.
-                        Call ProtectedSelfHolder040.Invoke(Me.txtPaymentTerms, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(.txtPaymentTerms)), StringTable2.GetString(232), "")))
+                        Call ProtectedSelfHolder040.Invoke(Me.txtPaymentTerms, DayHolder.Execute("", TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(.txtPaymentTerms)), StringTable2.GetString(232), "")))
                     Else
                         Call ProtectedSelfHolder040.Invoke(Me.txtPaymentTerms, "")
                     End If

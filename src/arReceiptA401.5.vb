@@ -281,7 +281,7 @@ Partial Public Class arReceiptA401
         ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReceiptNumber)))
         ' The barcode carries the same receipt number text as txtReceiptNumber. Only the barcode's
         ' state follows chkShowReceiptNumber below, and txtReceiptNumber is never toggled.
-        ClosingHolder.Invoke(barcodeReceiptNumber, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReceiptNumber)))
+        LateBoundTextSetter.Invoke(barcodeReceiptNumber, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReceiptNumber)))
         ProtectedSelfHolder040.Invoke(txtReference, SelfHolder042.Apply(Holder045.Invoke(detailForm.txtReference)))
         ' The amount from the form is printed only when this test passes. Otherwise txtAmount is
         ' cleared rather than left with its designed text.
@@ -303,7 +303,7 @@ Partial Public Class arReceiptA401
         ' The receipt date goes through several conversions before formatting, while the cheque
         ' date is formatted straight from its picker. Each uses its own DateFormat read from
         ' resources.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(detailForm.dtpReceiptDate)))), CType(ResourceReader.ReadInt32(186344), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(DateTextConverter.Invoke(InstanceHolder115.Invoke(detailForm.dtpReceiptDate)))), CType(ResourceReader.ReadInt32(186344), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(detailForm._datePaidPicker), CType(ResourceReader.ReadInt32(186348), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(detailForm.txtRemarks)))
 

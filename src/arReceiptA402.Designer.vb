@@ -130,7 +130,7 @@ Partial Public Class arReceiptA402
     Private _runningTotal As Double
     Private _lineNumber As Integer
     Private _reportKey As Integer
-    Private _sourceKey As Integer = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Current.Value)
+    Private _sourceKey As Integer = Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Current.Value)
 
     Public Sub New()
         MyBase.New()

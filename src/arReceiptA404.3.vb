@@ -31,13 +31,13 @@ Partial Public Class arReceiptA404
     End Sub
 
     Private Sub ApplyPrintSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
-        Dim rptPageSettings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
+        Dim rptPageSettings As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
 
         ' Every margin and page call below writes to the same settings object fetched above.
-        Support.FlightHolder.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197820)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197824)))
-        Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197828)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197832)))
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197820)))
+        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197824)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197828)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197832)))
         Support.ContextMenu.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197836), DataDynamics.ActiveReports.Document.PageOrientation))
 
         ' There is no Case Else, so any other format value leaves the paper kind and the extra
@@ -50,7 +50,7 @@ Partial Public Class arReceiptA404
             Case 2
                 Support.PaperKindSetter.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197848), System.Drawing.Printing.PaperKind))
                 ' Only format 2 sets these two extra values, on top of its paper kind.
-                Support.ZephyrHolder.Invoke(rptPageSettings, Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197852)))
+                Support.PaperHeightSetter.Invoke(rptPageSettings, Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197852)))
                 Support.PaperWidthSetter.Invoke(rptPageSettings, Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197856)))
         End Select
 

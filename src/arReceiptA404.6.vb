@@ -308,7 +308,7 @@ Partial Public Class arReceiptA404
         ProtectedSelfHolder040.Invoke(txtReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtReceiptNumber)))
         ' The barcode receives the receipt number whether or not chkBarcode is ticked; only its
         ' visibility depends on that box.
-        ClosingHolder.Invoke(bcReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtReceiptNumber)))
+        LateBoundTextSetter.Invoke(bcReceiptNumber, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtReceiptNumber)))
         ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Execute(Holder045.Invoke(detailForm.txtRemark)))
         ' When this test fails, txtCustomerCode is set to an empty string rather than left as it
         ' was.
@@ -331,7 +331,7 @@ Partial Public Class arReceiptA404
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Execute("", Holder045.Invoke(detailForm.txtAmountInWords)))
         ' The issue date passes through three conversions before formatting, while the due date is
         ' formatted straight from its picker. Each uses its own format code read at run time.
-        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(detailForm.dtpIssueDate)))), ResourceReader.ReadInt32(198660))))
+        ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(DateTextConverter.Invoke(InstanceHolder115.Invoke(detailForm.dtpIssueDate)))), ResourceReader.ReadInt32(198660))))
         ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(detailForm.dtpDueDate), ResourceReader.ReadInt32(198664))))
         ProtectedSelfHolder040.Invoke(txtCashier, DayHolder.Execute("", Holder045.Invoke(detailForm.txtCashier)))
 

@@ -170,7 +170,7 @@ Partial Public Class arReceiptA404
     ''' makes the name resolve from the root namespace, so a Support namespace nested under BelriRia
     ''' cannot shadow it.
     ''' </summary>
-    Dim _pageLimit As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.Settings.MaxLine)
+    Dim _pageLimit As Integer = Global.Support.RowCountReader.GetLimit(Global.Support.ReportContext.ActiveDocument.Settings.MaxLine)
     ''' <summary>
     ''' Shared, so it is read once per application domain, the first time the class's shared members
     ''' initialize, and every report instance sees the same value. Because it has no Global prefix,

@@ -53,7 +53,7 @@ Partial Public Class arReceiptA405
 				ProtectedSelfHolder040.Invoke(txtTotalInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Invoke(txtTotal)))))
 				x = BoolConverter.Invoke(detailForm.chkReference)
 				If x Then
-					ProtectedSelfHolder040.Invoke(txtReference, DayHolder.Invoke("", PolicyHolder.Invoke(SelfHolder042.Invoke(Holder045.Invoke(detailForm._referenceDocTextBox)), StringTable2.GetString(232), "")))
+					ProtectedSelfHolder040.Invoke(txtReference, DayHolder.Invoke("", TextReplacer.Invoke(SelfHolder042.Invoke(Holder045.Invoke(detailForm._referenceDocTextBox)), StringTable2.GetString(232), "")))
 				Else
 					ProtectedSelfHolder040.Invoke(txtReference, "")
 				End If

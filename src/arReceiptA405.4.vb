@@ -294,7 +294,7 @@ Partial Public Class arReceiptA405
         ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtCustomerName)))
         ' The delivery name always receives the customer name. Whether it appears is decided later
         ' by chkPrintDeliveryName.
-        ClosingHolder.Invoke(Me.txtDeliveryName, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtCustomerName)))
+        LateBoundTextSetter.Invoke(Me.txtDeliveryName, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtCustomerName)))
         ProtectedSelfHolder040.Invoke(Me.txtCustomerAddress, SelfHolder042.Call(Holder045.Invoke(frmMaster.txtAddress)))
         ' In the else branch, txtContact is set to an empty string instead of being left alone.
         ' This way a value from an earlier run does not carry over when the check on the contact
@@ -314,7 +314,7 @@ Partial Public Class arReceiptA405
         End If
         ProtectedSelfHolder040.Invoke(Me.txtShipTo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtShipToAddress)))
         ProtectedSelfHolder040.Invoke(Me.txtRemarks, DayHolder.Call("", Holder045.Invoke(frmMaster.txtRemarksEntry)))
-        ProtectedSelfHolder040.Invoke(Me.txtInvoiceDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frmMaster.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(201752), DateFormat))))
+        ProtectedSelfHolder040.Invoke(Me.txtInvoiceDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(DateTextConverter.Invoke(InstanceHolder115.Invoke(frmMaster.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(201752), DateFormat))))
         ProtectedSelfHolder040.Invoke(Me.txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frmMaster.dtpDueDate), CType(ResourceReader.ReadInt32(201756), DateFormat))))
         ProtectedSelfHolder040.Invoke(Me.txtReferenceNo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtReferenceNo)))
         ' Each print option sets the value box together with its label, so the two always change

@@ -109,7 +109,7 @@ Partial Public Class arReceiptA405
     Private _sumAmount As Double
     Private _rowCount As Integer
     Private _reportCode As Integer
-    Private _pageCount As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.Current.Value)
+    Private _pageCount As Integer = Global.Support.RowCountReader.GetLimit(Global.Support.ReportContext.ActiveDocument.Current.Value)
 
     Public Sub New()
         InitializeComponent()

@@ -70,11 +70,11 @@ Partial Public Class arReceiptA405
     ''' Page layout is applied first, then the fields are reset, then the header text is filled.
     ''' </summary>
     Private Sub OnReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
-        Dim c As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
-        Support.FlightHolder.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201056)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201060)))
-        Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201064)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201068)))
+        Dim c As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201056)))
+        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201060)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201064)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201068)))
         Support.ContextMenu.Invoke(c, Support.ResourceReader.ReadInt32(201072))
         ' Only paper options 0, 1 and 2 set the paper size; any other value leaves the page
         ' settings as the earlier steps left them.
@@ -87,7 +87,7 @@ Partial Public Class arReceiptA405
                 Support.PaperKindSetter.Invoke(c, Support.ResourceReader.ReadInt32(201084))
                 ' Option 2 also sets two further page values, each passed through
                 ' InstanceHolder108.Apply like the margins above.
-                Support.ZephyrHolder.Invoke(c, Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201088)))
+                Support.PaperHeightSetter.Invoke(c, Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201088)))
                 Support.PaperWidthSetter.Invoke(c, Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201092)))
         End Select
         c = Support.PageSettingsHolder.PageSettings

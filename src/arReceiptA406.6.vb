@@ -207,7 +207,7 @@ Partial Public Class arReceiptA406
         Me.txtInvoiceNo.Text = SelfHolder042.Execute(frm.txtInvoiceNo.Text)
         ' The barcode encodes the same invoice number that is printed as text. Both read the
         ' same form field.
-        ClosingHolder.Invoke(Me.barInvoiceNo, SelfHolder042.Execute(frm.txtInvoiceNo.Text))
+        LateBoundTextSetter.Invoke(Me.barInvoiceNo, SelfHolder042.Execute(frm.txtInvoiceNo.Text))
         Me.txtCustomerName.Text = SelfHolder042.Execute(frm.txtBuyer.Text)
         ' When this check fails, the deposit is cleared explicitly so that no earlier value is
         ' printed.
@@ -228,7 +228,7 @@ Partial Public Class arReceiptA406
         Me.txtBuyerAccount.Text = "" & frm.txtAccountNo.Text
         ' The due date goes through several conversions before it is formatted. The delivery
         ' date is formatted directly. Each uses a date format read from resources.
-        Me.txtDueDate.Text = "" & InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDueDate)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
+        Me.txtDueDate.Text = "" & InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(DateTextConverter.Invoke(InstanceHolder115.Invoke(frm.dtpDueDate)))), CType(ResourceReader.ReadInt32(205220), DateFormat))
         Me.txtDeliveryDate.Text = "" & InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(205224), DateFormat))
         Me.txtRemark.Text = "" & frm.txtRemark.Text
         ' The barcode's visibility follows the barcode check box on the form.

@@ -133,7 +133,7 @@ Partial Public Class arReceiptA406
     ''' built. A report must not be constructed while Support.ReportContext.ActiveDocument is unset,
     ''' because this initializer reads through it.
     ''' </summary>
-    Dim _recordCount As Integer = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.Value)
+    Dim _recordCount As Integer = Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Settings.Value)
 
     ''' <summary>
     ''' Construction runs in a fixed order: the base report, then the field initializers (including

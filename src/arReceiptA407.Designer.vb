@@ -132,7 +132,7 @@ Partial Public Class arReceiptA407
     Private _totalAmount As Double
     Private _rowIndex As Integer
     Private _pageLimit As Integer
-    Private _totalPages As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.Settings.PageCount)
+    Private _totalPages As Integer = Global.Support.RowCountReader.GetLimit(Global.Support.ReportContext.ActiveDocument.Settings.PageCount)
 
     Friend WithEvents Label18 As DataDynamics.ActiveReports.Label
     Friend WithEvents Label2 As DataDynamics.ActiveReports.Label

@@ -65,13 +65,13 @@ Partial Public Class arReceiptA408
     End Sub
 
     Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
-        Dim pstSetting As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
+        Dim pstSetting As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
         ' These four calls set the page margins on the same margins object taken from pstSetting;
         ' each value passes through ConvertUnit first.
-        Support.FlightHolder.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211312)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211316)))
-        Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211320)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211324)))
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211312)))
+        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211316)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211320)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211324)))
         ' Orientation is set before the paper kind so that each run starts from the same layout.
         Support.ContextMenu.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211328), PageOrientation))
         ' The company paper setting picks the paper kind; any value other than 0, 1 or 2 leaves
@@ -85,7 +85,7 @@ Partial Public Class arReceiptA408
                 ' Only this paper choice also sets two further page dimensions after the paper
                 ' kind.
                 Support.PaperKindSetter.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211340), System.Drawing.Printing.PaperKind))
-                Support.ZephyrHolder.Invoke(pstSetting, Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211344)))
+                Support.PaperHeightSetter.Invoke(pstSetting, Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211344)))
                 Support.PaperWidthSetter.Invoke(pstSetting, Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211348)))
         End Select
         pstSetting = Support.PageSettingsHolder.PageSettings

@@ -68,7 +68,7 @@ Partial Public Class arReceiptA408
             If bCheck Then
                 ' The cheque number prints only for cheque payments; otherwise it is cleared below
                 ' so no earlier value stays on the receipt.
-                Support.ProtectedSelfHolder040.Invoke(Me.txtChequeNo, Support.DayHolder.Execute("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Execute(Support.Holder045.Invoke(rptFrmPayment._bankRefTextBox)), Support.StringTable2.GetString(232), "")))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtChequeNo, Support.DayHolder.Execute("", Support.TextReplacer.Invoke(Support.SelfHolder042.Execute(Support.Holder045.Invoke(rptFrmPayment._bankRefTextBox)), Support.StringTable2.GetString(232), "")))
             Else
                 Support.ProtectedSelfHolder040.Invoke(Me.txtChequeNo, "")
             End If

@@ -270,7 +270,7 @@ Partial Public Class arReceiptA408
         detailForm = ReportContext.ActiveDocument.InvoiceForm
         ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))
         ' The same client name goes to both the text box and lblClientName.
-        ClosingHolder.Invoke(lblClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))
+        LateBoundTextSetter.Invoke(lblClientName, SelfHolder042.Run(Holder045.Invoke(detailForm.txtClientName)))
         ProtectedSelfHolder040.Invoke(txtReferenceNumber, SelfHolder042.Run(Holder045.Invoke(detailForm.txtReference)))
         ' The else writes an empty string, so the payment box is set on every pass instead of
         ' keeping an earlier value.
@@ -289,10 +289,10 @@ Partial Public Class arReceiptA408
         If condition2 Then ProtectedSelfHolder040.Invoke(txtDeliveryAddress, Holder045.Invoke(detailForm.txtAddress))
         ProtectedSelfHolder040.Invoke(txtClientTaxId, DayHolder.Run("", Holder045.Invoke(detailForm.txtTaxId)))
         ProtectedSelfHolder040.Invoke(txtClientRegistration, DayHolder.Run("", Holder045.Invoke(detailForm.txtRegistration)))
-        ' The due date passes through GuaranteeHolder, SelfHolder042 and ValueToDateConverter
+        ' The due date passes through DateTextConverter, SelfHolder042 and ValueToDateConverter
         ' before formatting, while the delivery date is formatted straight from its picker.
         ' Each format is a stored number cast to DateFormat.
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Run("", InstanceHolder093.Run(ValueToDateConverter.Invoke(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(detailForm.dtpDueDate)))), CType(ResourceReader.ReadInt32(212020), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Run("", InstanceHolder093.Run(ValueToDateConverter.Invoke(SelfHolder042.Run(DateTextConverter.Invoke(InstanceHolder115.Invoke(detailForm.dtpDueDate)))), CType(ResourceReader.ReadInt32(212020), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(detailForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(212024), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Run("", Holder045.Invoke(detailForm.txtNotes)))
 

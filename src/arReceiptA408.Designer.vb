@@ -118,7 +118,7 @@ Partial Public Class arReceiptA408
 	Private _runningTotal As Double
 	Private _pageCount As Integer
 	Private _lookupKey As Integer
-	Private _sessionId As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.GetCurrent().GetSessionId())
+	Private _sessionId As Integer = Global.Support.RowCountReader.GetLimit(Global.Support.ReportContext.ActiveDocument.GetCurrent().GetSessionId())
 
     Friend WithEvents FieldBox01 As DataDynamics.ActiveReports.TextBox
     Friend WithEvents FieldBox02 As DataDynamics.ActiveReports.TextBox

@@ -30,11 +30,11 @@ Partial Public Class arReceiptA409
     End Sub
 
     Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
-        Dim ps As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
-        FlightHolder.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215316)))
-        CreditNotes.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215320)))
-        CassiaHolder.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215324)))
-        BottomMarginSetter.Invoke(GridHolder.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215328)))
+        Dim ps As DataDynamics.ActiveReports.PageSettings = PageSettingsGetter.Invoke(Me)
+        LeftMarginSetter.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215316)))
+        CreditNotes.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215320)))
+        TopMarginSetter.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215324)))
+        BottomMarginSetter.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215328)))
         ' CType to an enum does not check the value, so an integer outside PageOrientation is
         ' passed on unchanged.
         Support.ContextMenu.Invoke(ps, CType(ResourceReader.ReadInt32(215332), DataDynamics.ActiveReports.Document.PageOrientation))
@@ -48,7 +48,7 @@ Partial Public Class arReceiptA409
                 PaperKindSetter.Invoke(ps, CType(ResourceReader.ReadInt32(215340), PaperKind))
             Case 2
                 PaperKindSetter.Invoke(ps, CType(ResourceReader.ReadInt32(215344), PaperKind))
-                ZephyrHolder.Invoke(ps, InstanceHolder108.Scale(ResourceReader.ReadSingle(215348)))
+                PaperHeightSetter.Invoke(ps, InstanceHolder108.Scale(ResourceReader.ReadSingle(215348)))
                 PaperWidthSetter.Invoke(ps, InstanceHolder108.Scale(ResourceReader.ReadSingle(215352)))
         End Select
 

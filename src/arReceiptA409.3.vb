@@ -43,7 +43,7 @@ Partial Public Class arReceiptA409
                 If blnOption Then
                     Support.ProtectedSelfHolder040.Apply(txtTax, Support.SlotHolder026.Invoke(Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215400)))), Support.StringTable2.GetString(9062)))
                 Else
-                    Support.ProtectedSelfHolder040.Apply(txtTax, Support.SharedHolder062.Invoke(Support.DogwoodHolder.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215404))), Support.StringTable2.GetString(10647))))
+                    Support.ProtectedSelfHolder040.Apply(txtTax, Support.SharedHolder062.Invoke(Support.TextConcatenator.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215404))), Support.StringTable2.GetString(10647))))
                 End If
                 Support.ProtectedSelfHolder040.Apply(txtAmount, Support.SlotHolder026.Invoke(Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215408)))), Support.StringTable2.GetString(9062)))
             End With

@@ -61,7 +61,7 @@ Partial Public Class arReceiptA409
                 If bFlag Then
                     ' The remarks text is passed through a substitution on a table string before
                     ' it is printed.
-                    Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Apply("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Apply(Support.Holder045.Invoke(oForm._remarkTextBox)), Support.StringTable2.GetString(232), "")))
+                    Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Apply("", Support.TextReplacer.Invoke(Support.SelfHolder042.Apply(Support.Holder045.Invoke(oForm._remarkTextBox)), Support.StringTable2.GetString(232), "")))
                 Else
                     Support.ProtectedSelfHolder040.Invoke(txtRemarks, "")
                 End If

@@ -39,11 +39,11 @@ Partial Public Class arReceiptA410
 
     Private Sub ApplyPageSetup(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         Dim x As DataDynamics.ActiveReports.PageSettings
-        x = Support.VervainHolder.Invoke(Me)
-        Support.FlightHolder.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219564)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219568)))
-        Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219572)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219576)))
+        x = Support.PageSettingsGetter.Invoke(Me)
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219564)))
+        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219568)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219572)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219576)))
         Support.ContextMenu.Invoke(x, CType(Support.ResourceReader.ReadInt32(219580), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only the three listed setting values change the paper kind. Any other value keeps the
         ' current paper kind. Only case 2 also sets two sizes, which go through ToReportUnits like
@@ -55,7 +55,7 @@ Partial Public Class arReceiptA410
                 Support.PaperKindSetter.Invoke(x, CType(Support.ResourceReader.ReadInt32(219588), System.Drawing.Printing.PaperKind))
             Case 2
                 Support.PaperKindSetter.Invoke(x, CType(Support.ResourceReader.ReadInt32(219592), System.Drawing.Printing.PaperKind))
-                Support.ZephyrHolder.Invoke(x, Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219596)))
+                Support.PaperHeightSetter.Invoke(x, Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219596)))
                 Support.PaperWidthSetter.Invoke(x, Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219600)))
         End Select
         x = Support.PageSettingsHolder.PageSettings

@@ -53,7 +53,7 @@ Partial Public Class arReceiptA410
                     ' wording is built from that report field's formatted text, not from the form.
                     Support.ProtectedSelfHolder040.Invoke(txtAmountText, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Run(Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtAmountDue)))))
                     If Support.BoolConverter.Invoke(.chkPrintRemarks) Then
-                        Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Run("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Run(Support.Holder045.Invoke(.txtRemarks)), Support.StringTable2.GetString(232), "")))
+                        Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Run("", Support.TextReplacer.Invoke(Support.SelfHolder042.Run(Support.Holder045.Invoke(.txtRemarks)), Support.StringTable2.GetString(232), "")))
                     Else
                         Support.ProtectedSelfHolder040.Invoke(txtRemarks, "")
                     End If

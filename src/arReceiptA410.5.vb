@@ -263,7 +263,7 @@ Partial Public Class arReceiptA410
         ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm._customerNameTextBox)))
         ' The copy field gets the same client text through a different setter. Its visibility is
         ' decided later by chkShowClientCopy, so its text is set even when it ends up hidden.
-        ClosingHolder.Apply(txtClientCopy, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
+        LateBoundTextSetter.Invoke(txtClientCopy, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
         ProtectedSelfHolder040.Apply(txtReference, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtReference)))
 
         ' The field is cleared explicitly when the test fails, so no earlier client address stays
@@ -288,7 +288,7 @@ Partial Public Class arReceiptA410
         ProtectedSelfHolder040.Apply(txtAmountInWords, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTotalInWords)))
         ' The issue date passes through extra conversions before formatting, while the due date is
         ' formatted directly. Each uses its own DateFormat value.
-        ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDate)))), CType(ResourceReader.ReadInt32(220360), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDate)))), CType(ResourceReader.ReadInt32(220360), DateFormat))))
         ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate), CType(ResourceReader.ReadInt32(220364), DateFormat))))
         ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtNotes)))
 

@@ -47,7 +47,7 @@ Partial Public Class arReceiptForm5Layer
     Private Sub HandleFetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
         _recordIndex = _recordIndex + Support.ConstantTable.ReadInt32(221264)
         ' The comparison is strict, so a record whose count equals the limit still prints.
-        If _recordIndex > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.PrintOptionsForm.RecordLimitBox) Then
+        If _recordIndex > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.PrintOptionsForm.RecordLimitBox) Then
             ' EOF is true whenever the stored value is nonzero.
             eArgs.EOF = Support.ConstantTable.ReadInt32(221268) <> 0
         Else

@@ -26,9 +26,9 @@ Partial Public Class arReceiptForm5Layer
                 ' from its own resource values. Keep the three branches in step when moving
                 ' these fields.
                 InstanceHolder126.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221468)))
-                OptionHolder.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221472)))
+                ReportControlWidthSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221472)))
                 InstanceHolder126.Apply(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221476)))
-                OptionHolder.Apply(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221480)))
+                ReportControlWidthSetter.Invoke(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221480)))
             Else
                 ' Same test as above, but on a path built from a fixed table string instead of
                 ' the product's logo file name.
@@ -45,9 +45,9 @@ Partial Public Class arReceiptForm5Layer
                     RouteHolder.Apply(picLogo)
                 End If
                 InstanceHolder126.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221492)))
-                OptionHolder.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221496)))
+                ReportControlWidthSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221496)))
                 InstanceHolder126.Apply(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221500)))
-                OptionHolder.Apply(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221504)))
+                ReportControlWidthSetter.Invoke(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221504)))
             End If
         Else
             condition = SlotHolder115.Invoke(DayHolder.Invoke(DatabaseModule.MessageText, StringTable2.GetString(295691)))
@@ -63,9 +63,9 @@ Partial Public Class arReceiptForm5Layer
                 RouteHolder.Apply(picLogo)
             End If
             InstanceHolder126.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221516)))
-            OptionHolder.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221520)))
+            ReportControlWidthSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221520)))
             InstanceHolder126.Apply(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221524)))
-            OptionHolder.Apply(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221528)))
+            ReportControlWidthSetter.Invoke(txtCompanyAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(221528)))
         End If
 
         ' Company name
@@ -230,7 +230,7 @@ Partial Public Class arReceiptForm5Layer
         ' Both dates are formatted with a Microsoft.VisualBasic DateFormat read from
         ' resources. The invoice date passes through extra conversions before formatting, and
         ' the due date does not, so a change to one does not carry over to the other.
-        ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(221952), DateFormat))))
+        ProtectedSelfHolder040.Apply(txtInvoiceDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpInvoiceDate)))), CType(ResourceReader.ReadInt32(221952), DateFormat))))
         ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceDetail.dtpDueDate), CType(ResourceReader.ReadInt32(221956), DateFormat))))
 
         ' The display flag for each date comes from its checkbox on the invoice detail screen.

@@ -43,9 +43,9 @@ Partial Public Class arReceiptForm6Layer
 				Holder009.Apply(picLogo, ResourceReader.ReadInt32(222968) <> 0)
 				PictureZoomSetter.Invoke(picLogo)
 				InstanceHolder126.Apply(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222972)))
-				OptionHolder.Apply(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222976)))
+				ReportControlWidthSetter.Invoke(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222976)))
 				InstanceHolder126.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222980)))
-				OptionHolder.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222984)))
+				ReportControlWidthSetter.Invoke(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222984)))
 				InstanceHolder126.Apply(txtCaption, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222988)))
 				InstanceHolder126.Apply(txtCaptionValue, InstanceHolder108.Invoke(ResourceReader.ReadSingle(222992)))
 			Else
@@ -63,11 +63,11 @@ Partial Public Class arReceiptForm6Layer
 					RouteHolder.Apply(picLogo)
 				End If
 				InstanceHolder126.Apply(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223004)))
-				OptionHolder.Apply(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223008)))
+				ReportControlWidthSetter.Invoke(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223008)))
 				InstanceHolder126.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223012)))
-				OptionHolder.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223016)))
+				ReportControlWidthSetter.Invoke(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223016)))
 				InstanceHolder126.Apply(txtCaption, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223020)))
-				InstanceHolder126.Apply(txtCaptionValue, CreditNoteHolder.Apply(txtCaption) + ReportControlWidthReader.Invoke(txtCaption))
+				InstanceHolder126.Apply(txtCaptionValue, ReportControlLeftReader.Invoke(txtCaption) + ReportControlWidthReader.Invoke(txtCaption))
 			End If
 		Else
 			' With no usable LogoFile, the same string-table file is tried first, and
@@ -83,11 +83,11 @@ Partial Public Class arReceiptForm6Layer
 				RouteHolder.Apply(picLogo)
 			End If
 			InstanceHolder126.Apply(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223032)))
-			OptionHolder.Apply(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223036)))
+			ReportControlWidthSetter.Invoke(txtHeading, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223036)))
 			InstanceHolder126.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223040)))
-			OptionHolder.Apply(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223044)))
+			ReportControlWidthSetter.Invoke(txtAddress, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223044)))
 			InstanceHolder126.Apply(txtCaption, InstanceHolder108.Invoke(ResourceReader.ReadSingle(223048)))
-			InstanceHolder126.Apply(txtCaptionValue, CreditNoteHolder.Apply(txtCaption) + ReportControlWidthReader.Invoke(txtCaption))
+			InstanceHolder126.Apply(txtCaptionValue, ReportControlLeftReader.Invoke(txtCaption) + ReportControlWidthReader.Invoke(txtCaption))
 		End If
 
 		' Tagline is tested against an empty string. The result decides whether the heading is
@@ -232,7 +232,7 @@ Partial Public Class arReceiptForm6Layer
 		ProtectedSelfHolder040.Apply(txtWords, SelfHolder042.Invoke(Holder045.Apply(frmInvoice.txtWords)))
 		' The entry date passes through several conversions before formatting, while the cheque
 		' date is formatted directly. The two can therefore differ in form for the same day.
-		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(frmInvoice.dtpDate)))), ResourceReader.ReadInt32(223460))))
+		ProtectedSelfHolder040.Apply(txtDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Apply(frmInvoice.dtpDate)))), ResourceReader.ReadInt32(223460))))
 		ProtectedSelfHolder040.Apply(txtChequeDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(frmInvoice._datePaidPicker), ResourceReader.ReadInt32(223464))))
 
 		' chkShowDate picks which of two stored flags is passed to Holder009 for txtDate.

@@ -50,7 +50,7 @@ Partial Public Class arReceiptForm6Layer
         ' The limit is re-read from the invoice window's item grid on every fetch, so the cut-off
         ' follows however many rows it holds at that moment. The test is strictly greater-than, so a
         ' fetch whose count equals the limit still takes the second branch.
-        If _pageIndex > KestrelHolder.GetLimit(ReportContext.ActiveDocument.InvoiceDetail._dataGridView) Then
+        If _pageIndex > RowCountReader.GetLimit(ReportContext.ActiveDocument.InvoiceDetail._dataGridView) Then
             FetchEofSetter.Invoke(eArgs, CBool(ResourceReader.ReadInt32(222788)))
         Else
             FetchEofSetter.Invoke(eArgs, CBool(ResourceReader.ReadInt32(222792)))
@@ -70,14 +70,14 @@ Partial Public Class arReceiptForm6Layer
 
     Private Sub InitializePageAndClearFields(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
         'LAYOUT DECLARAIONS-START
-        Dim settings As DataDynamics.ActiveReports.PageSettings = VervainHolder.Invoke(Me)
-        FlightHolder.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222812)))
-        CreditNotes.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222816)))
+        Dim settings As DataDynamics.ActiveReports.PageSettings = PageSettingsGetter.Invoke(Me)
+        LeftMarginSetter.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222812)))
+        CreditNotes.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222816)))
         ' Both parts are passed through ConvertUnits before adding, so they share one unit. With a
         ' HeightAdjustment of zero only the base value remains. CSng narrows the Double quotient
         ' to Single.
-        CassiaHolder.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222820)) + InstanceHolder108.ConvertUnits(CSng(AppFlags.HeightAdjustment / ResourceReader.ReadDouble(222824))))
-        BottomMarginSetter.Invoke(GridHolder.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222832)))
+        TopMarginSetter.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222820)) + InstanceHolder108.ConvertUnits(CSng(AppFlags.HeightAdjustment / ResourceReader.ReadDouble(222824))))
+        BottomMarginSetter.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222832)))
         Support.ContextMenu.Invoke(settings, CType(ResourceReader.ReadInt32(222836), PageOrientation))
         ' Only one bin value triggers the paper change. Every other bin keeps the margins and
         ' orientation set above.
@@ -86,7 +86,7 @@ Partial Public Class arReceiptForm6Layer
             ' The two size values are written after the paper kind for this bin, so they are the
             ' last ones applied.
             PaperKindSetter.Invoke(settings, CType(ResourceReader.ReadInt32(222844), System.Drawing.Printing.PaperKind))
-            ZephyrHolder.Invoke(settings, InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222848)))
+            PaperHeightSetter.Invoke(settings, InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222848)))
             PaperWidthSetter.Invoke(settings, InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222852)))
         End If
         ' These blanks run on every call, so fields start empty before data binds rather than

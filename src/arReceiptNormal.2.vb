@@ -232,7 +232,7 @@ Partial Public Class arReceiptNormal
         ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtCustomerName)))
         ' The signature line reuses the customer name, so a change to the name source here affects
         ' both fields.
-        ClosingHolder.Invoke(txtCustomerSignature, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtCustomerName)))
+        LateBoundTextSetter.Invoke(txtCustomerSignature, SelfHolder042.Run(Holder045.Invoke(invoiceForm.txtCustomerName)))
         ' When the amount test fails, the field is cleared to an empty string rather than left
         ' with its layout text.
         condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm._grandTotalTextBox), ResourceReader.ReadInt32(225956), ResourceReader.ReadInt32(225960) <> 0)

@@ -227,7 +227,7 @@ Partial Public Class arReceiptNormal1
             ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
             ' txtCancelledNumber always gets the invoice number. Whether it prints is decided by
             ' chkCancelled further down.
-            ClosingHolder.Apply(txtCancelledNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
+            LateBoundTextSetter.Invoke(txtCancelledNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
             test = SlotHolder078.Invoke(PloverHolder.Apply(._customerNameTextBox), ResourceReader.ReadInt32(228568), ResourceReader.ReadInt32(228572) <> 0)
             If test Then
                 ProtectedSelfHolder040.Apply(txtCustomerCode, SelfHolder042.Invoke(Holder045.Apply(._customerNameTextBox)))

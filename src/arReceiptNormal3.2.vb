@@ -13,7 +13,7 @@ Partial Public Class arReceiptNormal3
 		_detailCount = _detailCount + Support.ConstantTable.ReadInt32(233580)
 		' Checked on every fetch, so each row's visibility follows from how many rows came before
 		' it compared with the MaxRows limit.
-		If _detailCount > Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.MaxRows) Then
+		If _detailCount > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Settings.MaxRows) Then
 			Support.FetchHelper.SetVisible(b, Support.ConstantTable.ReadInt32(233584) <> 0)
 		Else
 			Support.FetchHelper.SetVisible(b, Support.ConstantTable.ReadInt32(233588) <> 0)
@@ -31,12 +31,12 @@ Partial Public Class arReceiptNormal3
 	End Sub
 
 	Private Sub OnReportStart(ByVal a As Object, ByVal b As EventArgs) Handles Me.ReportStart
-		Dim c As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.GetPageSettings(Me)
+		Dim c As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
 		' All four margins are set on the settings read at the top, before the paper branch runs.
-		Support.FlightHolder.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233608)))
-		Support.CreditNotes.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233612)))
-		Support.CassiaHolder.Apply(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233616)))
-		Support.BottomMarginSetter.Invoke(Support.GridHolder.GetMargins(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233620)))
+		Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233608)))
+		Support.CreditNotes.Apply(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233612)))
+		Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233616)))
+		Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233620)))
 		Support.ContextMenu.SetOrientation(c, CType(Support.ConstantTable.ReadInt32(233624), DataDynamics.ActiveReports.Document.PageOrientation))
 		' PaperType values other than 0 to 3 leave the paper kind unchanged and keep only the
 		' margins and orientation set above.
@@ -48,14 +48,14 @@ Partial Public Class arReceiptNormal3
 			Case 2
 				Support.PaperKindSetter.Invoke(c, CType(Support.ConstantTable.ReadInt32(233636), System.Drawing.Printing.PaperKind))
 				' Only cases 2 and 3 apply these two extra sizes, on top of their paper kind.
-				Support.ZephyrHolder.Apply(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233640)))
+				Support.PaperHeightSetter.Invoke(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233640)))
 				Support.PaperWidthSetter.Invoke(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233644)))
 			Case 3
 				' This replaces the orientation set before the Select, so that earlier call must
 				' stay ahead of it.
 				Support.ContextMenu.SetOrientation(c, CType(Support.ConstantTable.ReadInt32(233648), DataDynamics.ActiveReports.Document.PageOrientation))
-				Support.PaperKindSetter.Invoke(Support.VervainHolder.GetPageSettings(Me), CType(Support.ConstantTable.ReadInt32(233652), System.Drawing.Printing.PaperKind))
-				Support.ZephyrHolder.Apply(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233656)))
+				Support.PaperKindSetter.Invoke(Support.PageSettingsGetter.Invoke(Me), CType(Support.ConstantTable.ReadInt32(233652), System.Drawing.Printing.PaperKind))
+				Support.PaperHeightSetter.Invoke(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233656)))
 				Support.PaperWidthSetter.Invoke(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233660)))
 		End Select
 		c = Support.PageSettingsHolder.PageSettings

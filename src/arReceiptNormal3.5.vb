@@ -233,7 +233,7 @@ Partial Public Class arReceiptNormal3
         ' The printed number and the barcode come from the same txtInvoiceNumber text, so they
         ' always match.
         ProtectedSelfHolder040.Invoke(txtInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtInvoiceNumber)))
-        ClosingHolder.Invoke(barInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtInvoiceNumber)))
+        LateBoundTextSetter.Invoke(barInvoiceNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtInvoiceNumber)))
         ' When the check fails, the field is set to an empty string instead of keeping its
         ' previous text.
         condition = SlotHolder078.Execute(PloverHolder.Invoke(invoiceForm.txtClientCode), CObj(ResourceReader.ReadInt32(234256)), ResourceReader.ReadInt32(234260) <> 0)

@@ -301,10 +301,10 @@ Partial Public Class arReceiptTax5x9
         ' prefixed cheque number and bank name, so the block above must run first.
         blnCheck = SlotHolder078.Apply(PloverHolder.Invoke(frm._grandTotalTextBox), CObj(ConstantTable.ReadInt32(237776)), ConstantTable.ReadInt32(237780) <> 0)
         If blnCheck Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, InstanceHolder095.Apply(Holder045.Invoke(frm._remarkTextBox), strChequeNo, strBankName))
-        ' The receipt date goes through GuaranteeHolder, SelfHolder042 and ValueToDateConverter
+        ' The receipt date goes through DateTextConverter, SelfHolder042 and ValueToDateConverter
         ' before it is formatted. The cheque date below is formatted directly from the picker.
         ' Each uses its own DateFormat entry.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(frm.dtpReceiptDate)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(DateTextConverter.Invoke(InstanceHolder115.Invoke(frm.dtpReceiptDate)))), CType(ConstantTable.ReadInt32(237784), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(frm._datePaidPicker), CType(ConstantTable.ReadInt32(237788), DateFormat))))
 
         ' When this test fails, txtRemarks is not assigned in this method.

@@ -41,7 +41,7 @@ Partial Public Class arReceiptTaxA4
             If flag Then
                 ProtectedSelfHolder040.Invoke(Me.TextBox44, SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241108)))), StringTable2.GetString(9062)))
             Else
-                ProtectedSelfHolder040.Invoke(Me.TextBox44, SharedHolder062.Execute(DogwoodHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241112))), StringTable2.GetString(10647))))
+                ProtectedSelfHolder040.Invoke(Me.TextBox44, SharedHolder062.Execute(TextConcatenator.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241112))), StringTable2.GetString(10647))))
             End If
             ProtectedSelfHolder040.Invoke(Me.TextBox45, SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241116)))), StringTable2.GetString(9062)))
             Invoice = InvoiceDetailFormHolder.Form

@@ -56,7 +56,7 @@ Partial Public Class arReceiptTaxA4
                     ' field, so this line must follow the one that fills txtAmount.
                     ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Evaluate(DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtAmount)))))
                     If BoolConverter.Invoke(._printRemarkCheckBox) Then
-                        ProtectedSelfHolder040.Invoke(Me.txtNote, DayHolder.Evaluate("", PolicyHolder.Invoke(SelfHolder042.Evaluate(Holder045.Invoke(._remarkTextBox)), StringTable2.GetString(232), "")))
+                        ProtectedSelfHolder040.Invoke(Me.txtNote, DayHolder.Evaluate("", TextReplacer.Invoke(SelfHolder042.Evaluate(Holder045.Invoke(._remarkTextBox)), StringTable2.GetString(232), "")))
                     Else
                         ProtectedSelfHolder040.Invoke(Me.txtNote, "")
                     End If

@@ -147,7 +147,7 @@ Partial Public Class arReceiptTaxA4
 	''' InitializeComponent. The value comes from whatever document is current at that moment, and
 	''' it does not follow later changes to the current document.
 	''' </summary>
-	Dim _pageCount As Integer = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Current.PageCount)
+	Dim _pageCount As Integer = Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Current.PageCount)
 
 	Public Sub New()
 		' MyBase.New must stay first. The ActiveReport base has to exist before

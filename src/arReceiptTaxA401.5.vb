@@ -251,7 +251,7 @@ Partial Public Class arReceiptTaxA401
             ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(.txtCustomerName)))
             ' The name copy field is filled by a different call from the main name field. Its
             ' visibility is set further down from the name copy check box.
-            ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(.txtCustomerName)))
+            LateBoundTextSetter.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(.txtCustomerName)))
             ProtectedSelfHolder040.Invoke(txtCustomerNo, SelfHolder042.Call(Holder045.Invoke(.txtCustomerCode)))
             ' When the contact test fails, the contact field is set to an empty string rather than
             ' left with its designed text.
@@ -271,7 +271,7 @@ Partial Public Class arReceiptTaxA401
             ' The document date goes through extra conversions before formatting. The due date
             ' below is formatted straight from its picker. Each takes its DateFormat from a
             ' resource value.
-            ProtectedSelfHolder040.Invoke(txtDocumentDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(.dtpDocumentDate)))), CType(ResourceReader.ReadInt32(245332), DateFormat))))
+            ProtectedSelfHolder040.Invoke(txtDocumentDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(DateTextConverter.Invoke(InstanceHolder115.Invoke(.dtpDocumentDate)))), CType(ResourceReader.ReadInt32(245332), DateFormat))))
             ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(.dtpDueDate), CType(ResourceReader.ReadInt32(245336), DateFormat))))
             ProtectedSelfHolder040.Invoke(txtDocumentNo, DayHolder.Call("", Holder045.Invoke(.txtDocumentNo)))
             ' Each field and its label are switched together so a caption never shows without its

@@ -148,7 +148,7 @@ Partial Public Class arReceiptTaxA401
     ''' DetailsMaxRow after that does not reach an existing instance. ReportContext.ActiveDocument
     ''' must already be set before the report is constructed.
     ''' </summary>
-    Private _pageCount As Integer = KestrelHolder.GetLimit(ReportContext.ActiveDocument.Settings.DetailsMaxRow)
+    Private _pageCount As Integer = RowCountReader.GetLimit(ReportContext.ActiveDocument.Settings.DetailsMaxRow)
 
     ''' <summary>
     ''' VB runs the field initializers right after MyBase.New() and before InitializeComponent(). So

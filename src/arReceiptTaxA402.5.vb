@@ -69,7 +69,7 @@ Partial Public Class arReceiptTaxA402
             If BoolConverter.Apply(detailForm.chkShowRemarks) Then
                 ' Remarks appear only when the form asks for them. Otherwise the field is cleared,
                 ' so text from an earlier print never carries over.
-                ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", PolicyHolder.Apply(SelfHolder042.Invoke(Holder045.Apply(detailForm._remarkTextBox)), StringTable2.GetString(232), "")))
+                ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", TextReplacer.Invoke(SelfHolder042.Invoke(Holder045.Apply(detailForm._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
                 ProtectedSelfHolder040.Apply(txtRemarks, "")
             End If

@@ -30,13 +30,13 @@ Partial Public Class arReceiptTaxA403
     End Sub
 
     Private Sub ConfigurePage(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
-        Dim settings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
+        Dim settings As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
         ' The four margin values are read from the constant table. Each goes through
         ' InstanceHolder108.Apply before being set.
-        Support.FlightHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252028)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252032)))
-        Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252036)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252040)))
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252028)))
+        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252032)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252036)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252040)))
         ' The stored integer is cast straight to PageOrientation, so it must be a defined
         ' member of that enum.
         Support.ContextMenu.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252044), DataDynamics.ActiveReports.Document.PageOrientation))
@@ -50,7 +50,7 @@ Partial Public Class arReceiptTaxA403
             Case 2
                 Support.PaperKindSetter.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252056), System.Drawing.Printing.PaperKind))
                 ' Only the third paper choice also sets these two extra sizes.
-                Support.ZephyrHolder.Invoke(settings, Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252060)))
+                Support.PaperHeightSetter.Invoke(settings, Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252060)))
                 Support.PaperWidthSetter.Invoke(settings, Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252064)))
         End Select
         settings = Support.PageSettingsHolder.PageSettings

@@ -279,7 +279,7 @@ Partial Public Class arReceiptTaxA403
             ProtectedSelfHolder040.Invoke(Me.txtCustomerName, SelfHolder042.Run(Holder045.Invoke(.txtCustomerName)))
             ' The customer name goes into two controls through different setters. The small copy's
             ' visibility is handled by chkShowCustomer below.
-            ClosingHolder.Invoke(Me.txtCustomerNameSmall, SelfHolder042.Run(Holder045.Invoke(.txtCustomerName)))
+            LateBoundTextSetter.Invoke(Me.txtCustomerNameSmall, SelfHolder042.Run(Holder045.Invoke(.txtCustomerName)))
             ProtectedSelfHolder040.Invoke(Me.txtNotesData, SelfHolder042.Run(Holder045.Invoke(.txtNotes)))
             ' The tax number is copied only when this test on the screen field holds. Otherwise
             ' the field is explicitly blanked so its design text never prints.
@@ -298,7 +298,7 @@ Partial Public Class arReceiptTaxA403
             ProtectedSelfHolder040.Invoke(Me.txtTaxOfficeData, DayHolder.Run("", Holder045.Invoke(.txtTaxOffice)))
             ' The date control's value is converted through several steps before being formatted
             ' with a stored format argument. The time control is formatted directly.
-            ProtectedSelfHolder040.Invoke(Me.txtIssueDate, DayHolder.Run("", InstanceHolder093.Run(ValueToDateConverter.Invoke(SelfHolder042.Run(GuaranteeHolder.Run(InstanceHolder115.Invoke(.dtpIssueDate)))), ResourceReader.ReadInt32(253040))))
+            ProtectedSelfHolder040.Invoke(Me.txtIssueDate, DayHolder.Run("", InstanceHolder093.Run(ValueToDateConverter.Invoke(SelfHolder042.Run(DateTextConverter.Invoke(InstanceHolder115.Invoke(.dtpIssueDate)))), ResourceReader.ReadInt32(253040))))
             ProtectedSelfHolder040.Invoke(Me.txtIssueTime, DayHolder.Run("", InstanceHolder093.Run(InstanceHolder115.Invoke(.dtpIssueTime), ResourceReader.ReadInt32(253044))))
             ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, DayHolder.Run("", Holder045.Invoke(.txtTotalAmount)))
             ' Each checkbox switches a value control, and for date and time its label as well,

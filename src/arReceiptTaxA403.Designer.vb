@@ -106,7 +106,7 @@ Partial Public Class arReceiptTaxA403
 
 	Public Sub New()
 		MyBase.New()
-		_pageLimit = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Settings.LinesPerPage)
+		_pageLimit = Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Settings.LinesPerPage)
 		InitializeComponent()
 	End Sub
 	Friend WithEvents txtLblPrintStatusData As DataDynamics.ActiveReports.TextBox

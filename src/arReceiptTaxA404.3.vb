@@ -35,13 +35,13 @@ Partial Public Class arReceiptTaxA404
     End Sub
 
     Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
-        Dim objPageSettings As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
+        Dim objPageSettings As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
 
         ' All four values on this settings object go through Scale.
-        Support.FlightHolder.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256448)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256452)))
-        Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256456)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256460)))
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256448)))
+        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256452)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256456)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256460)))
         ' Orientation is set before the paper kind, for every page format.
         Support.ContextMenu.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256464), DataDynamics.ActiveReports.Document.PageOrientation))
 
@@ -55,7 +55,7 @@ Partial Public Class arReceiptTaxA404
                 Support.PaperKindSetter.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256476), System.Drawing.Printing.PaperKind))
                 ' Format 2 is the only case that also passes two more scaled values to the page
                 ' settings.
-                Support.ZephyrHolder.Invoke(objPageSettings, Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256480)))
+                Support.PaperHeightSetter.Invoke(objPageSettings, Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256480)))
                 Support.PaperWidthSetter.Invoke(objPageSettings, Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256484)))
         End Select
 

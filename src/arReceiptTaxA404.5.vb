@@ -83,7 +83,7 @@ Partial Public Class arReceiptTaxA404
             bTest = Support.BoolConverter.Invoke(frmDetails.chkPrintComments)
             If bTest Then
                 ' Concatenating with "" gives an empty string when the call returns Nothing.
-                txtComments.Text = "" & Support.PolicyHolder.Invoke(Support.SelfHolder042.Invoke(frmDetails._remarkTextBox.Text), Support.StringTable2.GetString(232), "")
+                txtComments.Text = "" & Support.TextReplacer.Invoke(Support.SelfHolder042.Invoke(frmDetails._remarkTextBox.Text), Support.StringTable2.GetString(232), "")
             Else
                 txtComments.Text = ""
             End If

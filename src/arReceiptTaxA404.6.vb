@@ -289,7 +289,7 @@ Partial Public Class arReceiptTaxA404
 			' The same invoice number feeds both the text and the barcode. The barcode's
 			' visibility is decided further down by chkPrintBarcode.
 			ProtectedSelfHolder040.Apply(txtInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
-			ClosingHolder.Apply(bcInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
+			LateBoundTextSetter.Invoke(bcInvoiceNumber, SelfHolder042.Invoke(Holder045.Apply(.txtInvoiceNumber)))
 			ProtectedSelfHolder040.Apply(txtControlNumber, SelfHolder042.Invoke(Holder045.Apply(.txtControlNo)))
 			' The order number is printed only when this test on txtOrderNo passes. Otherwise it
 			' is cleared so earlier text does not remain.
@@ -311,7 +311,7 @@ Partial Public Class arReceiptTaxA404
 			ProtectedSelfHolder040.Apply(txtCurrency, DayHolder.Invoke("", Holder045.Apply(.txtCurrencyDesc)))
 			' The due date goes through more conversion steps than the delivery date below. Both
 			' use a date format read from resources.
-			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(.dtpDueDate)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
+			ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Apply(.dtpDueDate)))), CType(ResourceReader.ReadInt32(257456), DateFormat))))
 			ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(.dtpDeliveryDate), CType(ResourceReader.ReadInt32(257460), DateFormat))))
 			ProtectedSelfHolder040.Apply(txtNotes, DayHolder.Invoke("", Holder045.Apply(.txtNotes)))
 			' Both branches set visibility explicitly, so the state never carries over from a

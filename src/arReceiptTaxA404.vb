@@ -151,7 +151,7 @@ Partial Public Class arReceiptTaxA404
   ''' is read from whichever document is current at that moment, and changing it later does not
   ''' alter the limit of a report already created.
   ''' </summary>
-  Private _rowLimit As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.Current.RowsPerPage)
+  Private _rowLimit As Integer = Global.Support.RowCountReader.GetLimit(Global.Support.ReportContext.ActiveDocument.Current.RowsPerPage)
 
   ''' <summary>
   ''' Shared, so the value is read once for the type, before its first use, and every instance sees

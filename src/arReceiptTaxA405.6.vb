@@ -88,7 +88,7 @@ Partial Public Class arReceiptTaxA405
             End If
 
             If BoolConverter.Invoke(frmInvoiceDetailX.chkShowNotes) Then
-                ProtectedSelfHolder040.Invoke(Me.txtNotes, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(frmInvoiceDetailX._remarkTextBox)), StringTable2.GetString(232), "")))
+                ProtectedSelfHolder040.Invoke(Me.txtNotes, DayHolder.Execute("", TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(frmInvoiceDetailX._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
                 ProtectedSelfHolder040.Invoke(Me.txtNotes, "")
             End If

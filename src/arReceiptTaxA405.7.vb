@@ -322,9 +322,9 @@ Partial Public Class arReceiptTaxA405
         ' exist when the report formats.
         invoiceForm = ReportContext.ActiveDocument.frmInvoiceDetail
         ProtectedSelfHolder040.Apply(txtClient, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
-        ' txtClientRepeat gets the same client text through ClosingHolder rather than
+        ' txtClientRepeat gets the same client text through LateBoundTextSetter rather than
         ' ProtectedSelfHolder040.
-        ClosingHolder.Apply(txtClientRepeat, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
+        LateBoundTextSetter.Invoke(txtClientRepeat, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtClient)))
         ProtectedSelfHolder040.Apply(txtOrderNo, SelfHolder042.Invoke(Holder045.Apply(invoiceForm.txtOrderNumber)))
         ' The customer code is cleared explicitly when the test fails. This keeps a code from an
         ' earlier pass from staying on the page.
@@ -345,7 +345,7 @@ Partial Public Class arReceiptTaxA405
         ProtectedSelfHolder040.Apply(txtPaymentTerms, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtTerms)))
         ' The due date goes through more conversions before formatting than the delivery date
         ' does. Each one formats with its own argument read at run time.
-        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(GuaranteeHolder.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate)))), ResourceReader.ReadInt32(261128))))
+        ProtectedSelfHolder040.Apply(txtDueDate, DayHolder.Invoke("", InstanceHolder093.Invoke(ValueToDateConverter.Invoke(SelfHolder042.Invoke(DateTextConverter.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDueDate)))), ResourceReader.ReadInt32(261128))))
         ProtectedSelfHolder040.Apply(txtDeliveryDate, DayHolder.Invoke("", InstanceHolder093.Invoke(InstanceHolder115.Apply(invoiceForm.dtpDeliveryDate), ResourceReader.ReadInt32(261132))))
         ProtectedSelfHolder040.Apply(txtRemarks, DayHolder.Invoke("", Holder045.Apply(invoiceForm.txtRemarks)))
 

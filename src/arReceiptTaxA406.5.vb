@@ -69,7 +69,7 @@ Partial Public Class arReceiptTaxA406
             End If
             condition = BoolConverter.Invoke(detailForm.ChkRemark)
             If condition Then
-                ProtectedSelfHolder040.Invoke(TxtRemark, DayHolder.Execute("", PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(detailForm._remarkTextBox)), StringTable2.GetString(232), "")))
+                ProtectedSelfHolder040.Invoke(TxtRemark, DayHolder.Execute("", TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(detailForm._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
                 ProtectedSelfHolder040.Invoke(TxtRemark, "")
             End If

@@ -334,7 +334,7 @@ Partial Public Class arReceiptTaxA406
         ProtectedSelfHolder040.Invoke(txtClientName, SelfHolder042.Call(Holder045.Invoke(f.txtClientName)))
         ' The client name goes into both the text box and lblClientName. Its visibility is decided
         ' separately by chkShowClientName below.
-        ClosingHolder.Invoke(lblClientName, SelfHolder042.Call(Holder045.Invoke(f.txtClientName)))
+        LateBoundTextSetter.Invoke(lblClientName, SelfHolder042.Call(Holder045.Invoke(f.txtClientName)))
         ProtectedSelfHolder040.Invoke(txtReferenceValue, SelfHolder042.Call(Holder045.Invoke(f.txtReference)))
         ' The else branch clears txtCivility, so the field never keeps a value from an earlier
         ' format when the test fails.
@@ -356,7 +356,7 @@ Partial Public Class arReceiptTaxA406
         ' The payment date passes through three conversions before formatting, while the receipt
         ' date below is formatted straight from its picker. Each uses its own stored DateFormat
         ' value.
-        ProtectedSelfHolder040.Invoke(txtPaymentDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(f.dtpPaymentDate)))), CType(ResourceReader.ReadInt32(264764), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtPaymentDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(DateTextConverter.Invoke(InstanceHolder115.Invoke(f.dtpPaymentDate)))), CType(ResourceReader.ReadInt32(264764), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(f.dtpReceiptDate), CType(ResourceReader.ReadInt32(264768), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtAmountInWords, DayHolder.Call("", Holder045.Invoke(f.txtAmountInWords)))
 

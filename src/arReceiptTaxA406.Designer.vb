@@ -4,7 +4,7 @@ Partial Public Class arReceiptTaxA406
 
     Public Sub New()
         MyBase.New()
-        _sourceIndex = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Current.SourceIndex)
+        _sourceIndex = Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Current.SourceIndex)
         InitializeComponent()
     End Sub
 

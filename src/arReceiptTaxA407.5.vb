@@ -267,7 +267,7 @@ Partial Public Class arReceiptTaxA407
         ProtectedSelfHolder040.Invoke(txtCustomerName, SelfHolder042.Call(Holder045.Invoke(frm.txtCustomerName)))
         ' The copy name is always filled in. Whether it shows is decided by chkShowCopyName
         ' below.
-        ClosingHolder.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(frm.txtCustomerName)))
+        LateBoundTextSetter.Invoke(txtCustomerNameCopy, SelfHolder042.Call(Holder045.Invoke(frm.txtCustomerName)))
         ProtectedSelfHolder040.Invoke(txtNote, SelfHolder042.Call(Holder045.Invoke(frm.txtNote)))
         ' The Else clears the branch box explicitly, so a failed check prints an empty box
         ' instead of the designer text.
@@ -288,7 +288,7 @@ Partial Public Class arReceiptTaxA407
         ProtectedSelfHolder040.Invoke(txtCustomerPhone, DayHolder.Call("", Holder045.Invoke(frm.txtPhone)))
         ' CType to DateFormat does not validate the table value, so an integer outside the
         ' enum is passed on to the formatting call as it is.
-        ProtectedSelfHolder040.Invoke(txtDocDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(frm.dtpDocDate)))), CType(ConstantTable.ReadInt32(267676), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtDocDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(DateTextConverter.Invoke(InstanceHolder115.Invoke(frm.dtpDocDate)))), CType(ConstantTable.ReadInt32(267676), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(frm.dtpDueDate), CType(ConstantTable.ReadInt32(267680), DateFormat))))
         ProtectedSelfHolder040.Invoke(txtRemark, DayHolder.Call("", Holder045.Invoke(frm.txtRemark)))
 

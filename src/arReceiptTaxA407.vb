@@ -125,7 +125,7 @@ Partial Public Class arReceiptTaxA407
     ''' document must exist by then, and later changes to the setting do not reach a report that
     ''' already exists.
     ''' </summary>
-    Private _pageLimit As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.Settings.RowsPerPage)
+    Private _pageLimit As Integer = Global.Support.RowCountReader.GetLimit(Global.Support.ReportContext.ActiveDocument.Settings.RowsPerPage)
 
     ''' <summary>
     ''' InitializeComponent must come after MyBase.New, because it adds the sections and controls to

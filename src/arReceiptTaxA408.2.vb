@@ -74,13 +74,13 @@ Partial Public Class arReceiptTaxA408
     End Sub
 
     Private Sub OnReportStart(sender As Object, e As EventArgs) Handles MyBase.ReportStart
-        Dim layout As DataDynamics.ActiveReports.PageSettings = Support.VervainHolder.Invoke(Me)
-        ' Each call takes GridHolder of the same layout object, so all four settings land on the
+        Dim layout As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
+        ' Each call takes PageMarginsReader of the same layout object, so all four settings land on the
         ' layout fetched above.
-        Support.FlightHolder.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270116)))
-        Support.CreditNotes.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270120)))
-        Support.CassiaHolder.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270124)))
-        Support.BottomMarginSetter.Invoke(Support.GridHolder.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270128)))
+        Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270116)))
+        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270120)))
+        Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270124)))
+        Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270128)))
         Support.ContextMenu.Invoke(layout, Support.ConstantTable.GetValue(270132))
 
         ' Paper size codes other than 0, 1 and 2 match no case, so the layout keeps whatever
@@ -94,7 +94,7 @@ Partial Public Class arReceiptTaxA408
                 Support.PaperKindSetter.Invoke(layout, Support.ConstantTable.GetValue(270144))
                 ' Only case 2 sets these two extra values; the other cases leave them as they
                 ' were.
-                Support.ZephyrHolder.Invoke(layout, Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270148)))
+                Support.PaperHeightSetter.Invoke(layout, Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270148)))
                 Support.PaperWidthSetter.Invoke(layout, Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270152)))
         End Select
 

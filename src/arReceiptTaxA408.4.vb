@@ -76,7 +76,7 @@ Partial Public Class arReceiptTaxA408
 
             blnCheck = Support.BoolConverter.Invoke(varInvoiceDetail.HasRemark)
             If blnCheck Then
-                Support.ProtectedSelfHolder040.Invoke(Me.TxtRemark, Support.DayHolder.Execute("", Support.PolicyHolder.Invoke(Support.SelfHolder042.Execute(Support.Holder045.Invoke(varInvoiceDetail.TxtRemark)), Support.StringTable2.GetString(232), "")))
+                Support.ProtectedSelfHolder040.Invoke(Me.TxtRemark, Support.DayHolder.Execute("", Support.TextReplacer.Invoke(Support.SelfHolder042.Execute(Support.Holder045.Invoke(varInvoiceDetail.TxtRemark)), Support.StringTable2.GetString(232), "")))
             Else
                 Support.ProtectedSelfHolder040.Invoke(Me.TxtRemark, "")
             End If

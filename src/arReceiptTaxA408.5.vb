@@ -318,9 +318,9 @@ Partial Public Class arReceiptTaxA408
         ' All customer fields below read from this one form reference.
         frm = ReportContext.ActiveDocument.InvoiceForm
         ProtectedSelfHolder040.Invoke(txtName, SelfHolder042.Execute(Holder045.Invoke(frm.txtName)))
-        ' lblName gets the same name text as txtName, through ClosingHolder instead of
+        ' lblName gets the same name text as txtName, through LateBoundTextSetter instead of
         ' ProtectedSelfHolder040.
-        ClosingHolder.Invoke(lblName, SelfHolder042.Execute(Holder045.Invoke(frm.txtName)))
+        LateBoundTextSetter.Invoke(lblName, SelfHolder042.Execute(Holder045.Invoke(frm.txtName)))
         ProtectedSelfHolder040.Invoke(txtCode, SelfHolder042.Execute(Holder045.Invoke(frm.txtCode)))
         ' When the SlotHolder078 test fails, txtTitle is cleared explicitly, so a title from an
         ' earlier document cannot carry over.
@@ -341,7 +341,7 @@ Partial Public Class arReceiptTaxA408
         ProtectedSelfHolder040.Invoke(txtTaxOffice, DayHolder.Execute("", Holder045.Invoke(frm.txtTaxOffice)))
         ' The date is converted through several steps before formatting with the ConstantTable
         ' value 270992. The time at 272 is formatted directly with its own value.
-        ProtectedSelfHolder040.Invoke(txtDate, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(frm.dtpDate)))), ConstantTable.ReadInt32(270992))))
+        ProtectedSelfHolder040.Invoke(txtDate, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(DateTextConverter.Invoke(InstanceHolder115.Invoke(frm.dtpDate)))), ConstantTable.ReadInt32(270992))))
         ProtectedSelfHolder040.Invoke(txtTime, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(frm.dtpTime), ConstantTable.ReadInt32(270996))))
         ProtectedSelfHolder040.Invoke(txtNumber, DayHolder.Execute("", Holder045.Invoke(frm.txtNumber)))
 

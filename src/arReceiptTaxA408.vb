@@ -107,7 +107,7 @@ Partial Public Class arReceiptTaxA408
     ''' current document's RowLimit doesn't reach a report that already exists. Constructing the
     ''' report therefore needs ReportContext.ActiveDocument.Current to be available first.
     ''' </summary>
-    Dim _recordCount As Integer = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Current.RowLimit)
+    Dim _recordCount As Integer = Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Current.RowLimit)
 
 
 

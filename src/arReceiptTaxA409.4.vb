@@ -69,7 +69,7 @@ Partial Public Class arReceiptTaxA409
             ' otherwise.
             blnCondition = BoolConverter.Invoke(recInvoiceInfo.chkShowRemarks)
             If blnCondition Then
-                ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Call("", PolicyHolder.Invoke(SelfHolder042.Call(Holder045.Invoke(recInvoiceInfo._remarkTextBox)), StringTable2.GetString(232), "")))
+                ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Call("", TextReplacer.Invoke(SelfHolder042.Call(Holder045.Invoke(recInvoiceInfo._remarkTextBox)), StringTable2.GetString(232), "")))
             Else
                 ProtectedSelfHolder040.Invoke(txtRemarks, "")
             End If

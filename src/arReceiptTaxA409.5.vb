@@ -262,7 +262,7 @@ Partial Public Class arReceiptTaxA409
         ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtNumber)))
         ' The barcode and txtNumber take the same source text, so the printed number and the
         ' barcode match.
-        ClosingHolder.Invoke(bcNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtNumber)))
+        LateBoundTextSetter.Invoke(bcNumber, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtNumber)))
         ProtectedSelfHolder040.Invoke(txtSeries, SelfHolder042.Execute(Holder045.Invoke(invoiceForm.txtSeriesCode)))
         ' The customer text is printed only when the cboCustomer test passes. Otherwise an
         ' empty string is written, so no earlier value remains.
@@ -284,7 +284,7 @@ Partial Public Class arReceiptTaxA409
         ' The issue time goes through several conversions before formatting. The DateFormat
         ' value is a stored number cast to the VB DateFormat enumeration, so it must be a
         ' member of that enumeration.
-        ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(GuaranteeHolder.Execute(InstanceHolder115.Invoke(invoiceForm.dtpIssueTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
+        ProtectedSelfHolder040.Invoke(txtIssueTime, DayHolder.Execute("", InstanceHolder093.Execute(ValueToDateConverter.Invoke(SelfHolder042.Execute(DateTextConverter.Invoke(InstanceHolder115.Invoke(invoiceForm.dtpIssueTime)))), CType(ResourceReader.ReadInt32(274344), DateFormat))))
         ' The delivery date is formatted directly, without the extra conversions used for the
         ' issue time.
         ProtectedSelfHolder040.Invoke(txtDeliveryDate, DayHolder.Execute("", InstanceHolder093.Execute(InstanceHolder115.Invoke(invoiceForm.dtpDeliveryDate), CType(ResourceReader.ReadInt32(274348), DateFormat))))

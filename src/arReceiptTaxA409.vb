@@ -145,7 +145,7 @@ Partial Public Class arReceiptTaxA409
     ''' ActiveDocument or Current is Nothing at that moment, construction fails with a
     ''' NullReferenceException.
     ''' </summary>
-    Dim _pageCount As Integer = Support.KestrelHolder.GetLimit(Support.ReportContext.ActiveDocument.Current.RowsPerPage)
+    Dim _pageCount As Integer = Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Current.RowsPerPage)
 #Region "Assign Report Language"
     ''' <summary>
     ''' Init Sub-Report

@@ -47,7 +47,7 @@ Partial Public Class arReceiptTaxA410
                 If BoolConverter.Apply(objDetail.chkShowNotes) Then
                     ' Notes appear only when chkShowNotes is checked. Otherwise the field is
                     ' emptied so no earlier text remains.
-                    ProtectedSelfHolder040.Apply(Me.txtNotes, DayHolder.Invoke("", PolicyHolder.Apply(SelfHolder042.Invoke(Holder045.Apply(objDetail._remarkTextBox)), StringTable2.GetString(232), "")))
+                    ProtectedSelfHolder040.Apply(Me.txtNotes, DayHolder.Invoke("", TextReplacer.Invoke(SelfHolder042.Invoke(Holder045.Apply(objDetail._remarkTextBox)), StringTable2.GetString(232), "")))
                 Else
                     ProtectedSelfHolder040.Apply(Me.txtNotes, "")
                 End If

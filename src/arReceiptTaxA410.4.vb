@@ -268,7 +268,7 @@ Partial Public Class arReceiptTaxA410
         ProtectedSelfHolder040.Invoke(txtNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtNumber)))
         ' barNumber receives the same number text as txtNumber. Its visibility is set later,
         ' from chkShowNumber.
-        ClosingHolder.Invoke(barNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtNumber)))
+        LateBoundTextSetter.Invoke(barNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtNumber)))
         ProtectedSelfHolder040.Invoke(txtRectifiedNumber, SelfHolder042.Apply(Holder045.Invoke(invoiceForm.txtRectified)))
         ' When the payment-method check fails, the field is cleared explicitly so that no
         ' earlier text survives.
@@ -289,7 +289,7 @@ Partial Public Class arReceiptTaxA410
         ProtectedSelfHolder040.Invoke(txtPayerId, DayHolder.Apply("", Holder045.Invoke(invoiceForm.txtPayerId)))
         ' The due date passes through more steps than the issue date before InstanceHolder093
         ' is applied. Each date takes its own stored value as the last argument.
-        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(GuaranteeHolder.Apply(InstanceHolder115.Invoke(invoiceForm.dtDueDate)))), ResourceReader.ReadInt32(277852))))
+        ProtectedSelfHolder040.Invoke(txtDueDate, DayHolder.Apply("", InstanceHolder093.Apply(ValueToDateConverter.Invoke(SelfHolder042.Apply(DateTextConverter.Invoke(InstanceHolder115.Invoke(invoiceForm.dtDueDate)))), ResourceReader.ReadInt32(277852))))
         ProtectedSelfHolder040.Invoke(txtIssueDate, DayHolder.Apply("", InstanceHolder093.Apply(InstanceHolder115.Invoke(invoiceForm.dtIssueDate), ResourceReader.ReadInt32(277856))))
         ProtectedSelfHolder040.Invoke(txtNotes, DayHolder.Apply("", Holder045.Invoke(invoiceForm.txtNotes)))
 

@@ -119,7 +119,7 @@ Partial Public Class arReceiptTaxA410
     Private _lineCount As Integer
     Private _amountTotal As Double
     Private _columnIndex As Integer
-    Private _recordCount As Integer = Global.Support.KestrelHolder.GetLimit(Global.Support.ReportContext.ActiveDocument.Settings.LineLimit)
+    Private _recordCount As Integer = Global.Support.RowCountReader.GetLimit(Global.Support.ReportContext.ActiveDocument.Settings.LineLimit)
 
     Public Sub New()
         MyBase.New()

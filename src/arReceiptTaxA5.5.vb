@@ -290,7 +290,7 @@ Partial Public Class arReceiptTaxA5
         If check Then ProtectedSelfHolder040.Invoke(txtCustomerAddress, InstanceHolder095.Call(Holder045.Invoke(invoiceForm.txtAddress), customerCity, customerPin))
         ' The receipt date goes through more conversions than the cheque date at 231, and each
         ' date uses its own stored format argument.
-        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(GuaranteeHolder.Call(InstanceHolder115.Invoke(invoiceForm.dtpReceiptDate)))), ResourceReader.ReadInt32(281668))))
+        ProtectedSelfHolder040.Invoke(txtReceiptDate, DayHolder.Call("", InstanceHolder093.Call(ValueToDateConverter.Invoke(SelfHolder042.Call(DateTextConverter.Invoke(InstanceHolder115.Invoke(invoiceForm.dtpReceiptDate)))), ResourceReader.ReadInt32(281668))))
         ProtectedSelfHolder040.Invoke(txtChequeDate, DayHolder.Call("", InstanceHolder093.Call(InstanceHolder115.Invoke(invoiceForm._datePaidPicker), ResourceReader.ReadInt32(281672))))
         check = If(SlotHolder106.Call(Holder045.Invoke(invoiceForm.txtNarration), "", ResourceReader.ReadInt32(281676) <> 0) = ResourceReader.ReadInt32(281680), 1, 0) = ResourceReader.ReadInt32(281684)
         If check Then

@@ -32,14 +32,14 @@ Partial Public Class frmBarcodeMain
     End Sub
 
     Private Sub InitializeForm(sender As Object, e As EventArgs) Handles MyBase.Load
-        FuelHolder.InvokeStatic(LocaleHolder.InvokeStatic(StringTable2.GetString(538), Support.ConstantTable.ReadSingle(4668), CType(Support.ConstantTable.ReadInt32(4672), FontStyle), CType(Support.ConstantTable.ReadInt32(4676), GraphicsUnit), CByte(Support.ConstantTable.ReadInt32(4680))))
+        WindowFontHolder.Invoke(CharSetFontFactory.Invoke(StringTable2.GetString(538), Support.ConstantTable.ReadSingle(4668), CType(Support.ConstantTable.ReadInt32(4672), FontStyle), CType(Support.ConstantTable.ReadInt32(4676), GraphicsUnit), CByte(Support.ConstantTable.ReadInt32(4680))))
         ControlBoxSetter.Invoke(Me, Support.ConstantTable.ReadInt32(4684) <> 0)
-        VesperHolder.Invoke(Me, Support.ConstantTable.ReadInt32(4688) <> 0)
-        DrinkHolder.Invoke(Me, Support.ConstantTable.ReadInt32(4692) <> 0)
-        DimensionHolder.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4696), FormBorderStyle))
+        MaximizeBoxSetter.Invoke(Me, Support.ConstantTable.ReadInt32(4688) <> 0)
+        MinimizeBoxSetter.Invoke(Me, Support.ConstantTable.ReadInt32(4692) <> 0)
+        FormBorderStyleSetter.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4696), FormBorderStyle))
         TerminalLock.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4700), DockStyle))
         FormNameSetter.Invoke(Me, StringTable2.GetString(6389))
-        DiscountRule.Invoke(CaptionLabel, YearEndHolder.InvokeStatic())
+        DiscountRule.Invoke(CaptionLabel, ControlFaceColorGetter.Invoke())
 
         ' The option lists are filled first; the option states below are set only after that.
         Call FillSelectionLists()
@@ -118,26 +118,26 @@ Partial Public Class frmBarcodeMain
         DatabaseModule.DataSet = DataSetFactory.Invoke()
         ' The connection is opened only when its state equals the stored value. In any other state
         ' it is used as it is.
-        If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = Support.ConstantTable.ReadInt32(4796) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
+        If CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = Support.ConstantTable.ReadInt32(4796) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
 
         Try
             If BoolConverter.Invoke(SecondOption) Then
-                DatabaseModule.Command = JuniperHolder.InvokeStatic(StringTable2.GetString(6739), DatabaseModule.Connection)
+                DatabaseModule.Command = ConnectionCommandFactory.Invoke(StringTable2.GetString(6739), DatabaseModule.Connection)
             Else
-                DatabaseModule.Command = JuniperHolder.InvokeStatic(StringTable2.GetString(6866), DatabaseModule.Connection)
+                DatabaseModule.Command = ConnectionCommandFactory.Invoke(StringTable2.GetString(6866), DatabaseModule.Connection)
             End If
 
-            DatabaseModule.Adapter = AdapterHolder.InvokeStatic(DatabaseModule.Command)
+            DatabaseModule.Adapter = OleDbDataAdapterFactory.InvokeStatic(DatabaseModule.Command)
             DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
 
-            For Each row In CommentHolder.Invoke(WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), Support.ConstantTable.ReadInt32(4800)))
+            For Each row In CommentHolder.Invoke(TableAtIndexGetter.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), Support.ConstantTable.ReadInt32(4800)))
                 AutoCompleteItemAdder.Invoke(suggestions, SelfHolder134.Invoke(RowItemReader.Invoke(row, Support.ConstantTable.ReadInt32(4804))))
             Next
 
         Catch ex As Exception
             ' On any failure a message is shown and the form keeps running. Suggestions added
             ' before the failure stay in the list.
-            MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(4812), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(4816), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(4812), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(4816), MessageBoxIcon))
         Finally
             ' The adapter, command and connection are passed on once the load ends, whether or
             ' not it succeeded. The loop above reads only the DataSet in memory.

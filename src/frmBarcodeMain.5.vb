@@ -7,14 +7,14 @@ Partial Class frmBarcodeMain
         ' Both calls act on DataGridViewX1 before any column is built, so they must stay ahead
         ' of the column additions below.
         PageLayout.Invoke(Holder41.Invoke(Me.DataGridViewX1))
-        NightjarHolder.Invoke(EquipmentHolder.Invoke(Me.DataGridViewX1))
+        GridColumnsClearer.Invoke(GridColumnsGetter.Invoke(Me.DataGridViewX1))
         Dim textColumn1 As DataGridViewTextBoxColumn = TextBoxColumnFactory.Create()
         Dim textColumn2 As DataGridViewTextBoxColumn = TextBoxColumnFactory.Create()
         Dim textColumn3 As DataGridViewTextBoxColumn = TextBoxColumnFactory.Create()
         Dim doubleColumn As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn = DoubleInputColumnFactory.Create()
         Dim integerColumn As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn = IntegerInputColumnFactory.Create()
         Dim buttonColumn As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn = ToolbarState.Create()
-        Dim gridColumns As DataGridViewColumnCollection = EquipmentHolder.Invoke(Me.DataGridViewX1)
+        Dim gridColumns As DataGridViewColumnCollection = GridColumnsGetter.Invoke(Me.DataGridViewX1)
         ' The column count and the six slot indices are read from consecutive stored values
         ' four bytes apart, matching the size of an Int32: 4996 holds the count and 5000 to
         ' 5020 hold the indices. The count must be at least six and the indices must all
@@ -34,7 +34,7 @@ Partial Class frmBarcodeMain
         TillCounts.Invoke(textColumn1, StringTable2.GetString(8966))
         ' Any nonzero stored value becomes True. The same rule holds for every flag read with
         ' "<> 0" below.
-        MilestoneHolder.Invoke(textColumn1, ResourceReader.ReadInt32(5024) <> 0)
+        ColumnVisibilitySetter.Invoke(textColumn1, ResourceReader.ReadInt32(5024) <> 0)
 
         ColumnNameSetter.Invoke(textColumn2, StringTable2.GetString(8985))
         TillCounts.Invoke(textColumn2, StringTable2.GetString(9336))
@@ -62,7 +62,7 @@ Partial Class frmBarcodeMain
         OpeningBalance.Invoke(integerColumn, ResourceReader.ReadInt32(5056) <> 0)
         IntegerColumnMinimumSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5060))
         LocaleSettings.Invoke(integerColumn, ResourceReader.ReadInt32(5064))
-        ExchangeRateHolder.Invoke(integerColumn, ResourceReader.ReadInt32(5068))
+        IntegerColumnIncrementSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5068))
 
         TillCounts.Invoke(buttonColumn, "")
         ButtonColumnTextSetter.Invoke(buttonColumn, StringTable2.GetString(9435))
@@ -76,15 +76,15 @@ Partial Class frmBarcodeMain
         AllowUserToDeleteRowsSetter.Invoke(grid, ResourceReader.ReadInt32(5088) <> 0)
         AllowUserToResizeRowsSetter.Invoke(grid, ResourceReader.ReadInt32(5092) <> 0)
         CheckHandler.Invoke(grid, ResourceReader.ReadInt32(5096) <> 0)
-        YellowthroatHolder.Invoke(grid, ResourceReader.ReadInt32(5100) <> 0)
+        ColumnReorderFlagSetter.Invoke(grid, ResourceReader.ReadInt32(5100) <> 0)
         GridSelectionModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(5104), DataGridViewSelectionMode))
         DataGridViewMultiSelectSetter.Invoke(grid, ResourceReader.ReadInt32(5108) <> 0)
         ' This reads the same string entry as the cell-style font at the end, so both fonts
         ' change together if that entry changes.
         GridFontSetter.Invoke(grid, SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5112)))
-        IbexHolder.Invoke(grid, CType(ResourceReader.ReadInt32(5116), DataGridViewColumnHeadersHeightSizeMode))
+        ColumnHeadersHeightSizeModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(5116), DataGridViewColumnHeadersHeightSizeMode))
         RowHeadersVisibleSetter.Invoke(grid, ResourceReader.ReadInt32(5120) <> 0)
-        AgingHolder.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(5124))
+        RowHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(5124))
         RowMinimumHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(5128))
         ColumnHeadersHeightSetter.Invoke(grid, ResourceReader.ReadInt32(5132))
         HeaderVisualStylesSetter.Invoke(grid, ResourceReader.ReadInt32(5136) <> 0)
@@ -94,12 +94,12 @@ Partial Class frmBarcodeMain
         CellForeColorSetter.Invoke(DefaultCellStyleGetter.Invoke(grid), GiftWrapOptions.Create())
         AutoSizeColumnsModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(5140), DataGridViewAutoSizeColumnsMode))
         ColumnAutoResizer.Invoke(grid)
-        SummaryPanel.Invoke(ShipmentHolder.Invoke(grid), SelectionColorGetter.Create())
+        SummaryPanel.Invoke(RowHeadersCellStyleGetter.Invoke(grid), SelectionColorGetter.Create())
 
         Dim cellStyle As DataGridViewCellStyle = ShiftReports.Invoke(grid)
         SummaryPanel.Invoke(cellStyle, HighlightColorGetter.Create())
         ShippingRates.Invoke(cellStyle, GiftWrapOptions.Create())
-        OnyxHolder.Invoke(cellStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5144), CType(ResourceReader.ReadInt32(5148), FontStyle)))
+        CellStyleFontSetter.Invoke(cellStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5144), CType(ResourceReader.ReadInt32(5148), FontStyle)))
     End Sub
 
 End Class

@@ -19,26 +19,26 @@ Partial Public Class frmBarcodeMain
         Else
             DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(10078), Replace(barcode, "'", "''"), StringTable2.GetString(10035))
         End If
-        condition = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(5160)
+        condition = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(5160)
         If condition Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-        cmd = PlanHolder.Execute()
+        cmd = OleDbCommandFactory.Invoke()
         CommandConnectionSetter.Invoke(cmd, DatabaseModule.Connection)
-        StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
+        CommandTextSetter.Invoke(cmd, DatabaseModule.SqlText)
         DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmd)
         Try
         ' The row count is taken before the grid changes. It serves both as the index the new row
         ' is expected to land at and as the value stored in that row's first cell.
-        rowCount = KestrelHolder.GetLimit(dgvMain)
+        rowCount = RowCountReader.GetLimit(dgvMain)
         Dim hasRows As Boolean = DataReaderAdvancer.Invoke(DatabaseModule.Reader)
-        condition = RavenHolder.Invoke(DatabaseModule.Reader)
+        condition = ReaderHasRowsChecker.Invoke(DatabaseModule.Reader)
         If condition Then
             found = ResourceReader.ReadInt32(5164) <> 0
             Dim firstIndex As Integer = ResourceReader.ReadInt32(5168)
-            lastIndex = KestrelHolder.GetLimit(dgvMain) - ResourceReader.ReadInt32(5172)
+            lastIndex = RowCountReader.GetLimit(dgvMain) - ResourceReader.ReadInt32(5172)
             ' Each existing row's key cell is compared with the product just read. The first match
             ' flags the item as already in the sale and stops the scan.
             For index = firstIndex To lastIndex Step ResourceReader.ReadInt32(5192)
-                condition = OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), index)), ResourceReader.ReadInt32(5176))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(5180) <> 0)
+                condition = ValuesEqualChecker.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), index)), ResourceReader.ReadInt32(5176))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(5180) <> 0)
                 If condition Then
                     found = ResourceReader.ReadInt32(5184) <> 0
                     result = ResourceReader.ReadInt32(5188) <> 0
@@ -50,7 +50,7 @@ Partial Public Class frmBarcodeMain
                 If AppFlags.IsQuietMode Then
                     ' This early return skips the shared cleanup at the end, so the reader and
                     ' command are released here before leaving.
-                    If If(KestrelHolder.GetLimit(dgvMain) < ResourceReader.ReadInt32(5200), 1, 0) = ResourceReader.ReadInt32(5204) Then
+                    If If(RowCountReader.GetLimit(dgvMain) < ResourceReader.ReadInt32(5200), 1, 0) = ResourceReader.ReadInt32(5204) Then
                         Dim answer As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(9079), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(5208), MessageBoxButtons), CType(ResourceReader.ReadInt32(5212), MessageBoxIcon))
                         ReaderCloser.Invoke(DatabaseModule.Reader)
                         ObjectDisposer.Invoke(cmd)
@@ -91,9 +91,9 @@ Partial Public Class frmBarcodeMain
     End Function
 
     Private Sub HandleGridCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles listBarcode.CellClick
-        Dim columnIndex As Integer = LineItemHolder.Invoke(e)
+        Dim columnIndex As Integer = CellEventColumnIndexReader.Invoke(e)
         If columnIndex = ResourceReader.ReadInt32(5252) Then
-            RemoveGridRow(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(EquipmentHolder.Invoke(dgvMain), LineItemHolder.Invoke(e))))
+            RemoveGridRow(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(GridColumnsGetter.Invoke(dgvMain), CellEventColumnIndexReader.Invoke(e))))
             Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
         End If
     End Sub
@@ -101,7 +101,7 @@ Partial Public Class frmBarcodeMain
     Private Sub RemoveGridRow(value As String)
         ' The current row is removed only when the passed cell value compares as required against
         ' the stored string.
-        If SlotHolder106.Execute(value, StringTable2.GetString(9452), ResourceReader.ReadInt32(5256) <> 0) = ResourceReader.ReadInt32(5260) Then LedgerEntryHolder.Invoke(Holder41.Invoke(dgvMain), CurrentRowReader.Invoke(dgvMain))
+        If SlotHolder106.Execute(value, StringTable2.GetString(9452), ResourceReader.ReadInt32(5256) <> 0) = ResourceReader.ReadInt32(5260) Then GridRowRemover.Invoke(Holder41.Invoke(dgvMain), CurrentRowReader.Invoke(dgvMain))
         Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
     End Sub
 
@@ -149,7 +149,7 @@ Partial Public Class frmBarcodeMain
                     ' is why the field is cleared just before opening it and again after the
                     ' retry, so a stale pick is never looked up twice.
                     ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
-                    Dim answer As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
+                    Dim answer As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
                     condition = EmptyStringCheck.Execute(DatabaseModule.UserName) > ResourceReader.ReadInt32(5336) Or If(SlotHolder106.Execute(SelfHolder042.Execute(DatabaseModule.UserName), "", ResourceReader.ReadInt32(5340) <> 0) = ResourceReader.ReadInt32(5344), 1, 0) = ResourceReader.ReadInt32(5348)
                     If condition Then
                         Dim found As Boolean = LookupBarcode(DatabaseModule.UserName)

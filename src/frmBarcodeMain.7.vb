@@ -9,8 +9,8 @@ Partial Public Class frmBarcodeMain
         DatabaseModule.UserName = ""
         AppFlags.blnSearch = ResourceReader.ReadInt32(5356) <> 0
         AppFlags.blnSearchBarcode = ResourceReader.ReadInt32(5360) <> 0
-        Dim oProduct As frmProduct = FalconHolder.Invoke()
-        Dim dResult As System.Windows.Forms.DialogResult = MeterHolder.Run(oProduct)
+        Dim oProduct As frmProduct = ProductFormFactory.Invoke()
+        Dim dResult As System.Windows.Forms.DialogResult = ModalDialogShower.Invoke(oProduct)
         ' Or is not short-circuiting, so both tests always run, even when the first one already
         ' decides.
         If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(5364) Or (If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(5368) <> 0) = ResourceReader.ReadInt32(5372), 1, 0) = ResourceReader.ReadInt32(5376)) Then
@@ -32,16 +32,16 @@ Partial Public Class frmBarcodeMain
         Dim dtSettings As System.Data.DataTable
         ' When this test holds, the handler does nothing: no database read, no report and no panel
         ' switch.
-        Dim blnCheck As Boolean = (If(RoundingHolder.Run(Holder41.Run(grdPrintItem)) > ResourceReader.ReadInt32(5384), 1, 0) = ResourceReader.ReadInt32(5388))
+        Dim blnCheck As Boolean = (If(GridRowCountReader.Invoke(Holder41.Run(grdPrintItem)) > ResourceReader.ReadInt32(5384), 1, 0) = ResourceReader.ReadInt32(5388))
         If blnCheck Then
         Else
-            blnCheck = YewHolder.Run(DatabaseModule.Connection) = ResourceReader.ReadInt32(5392)
+            blnCheck = ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(5392)
             If blnCheck Then ConnectionOpener.Invoke(DatabaseModule.Connection)
             DatabaseModule.SqlText = StringTable2.GetString(10653)
             DatabaseModule.Adapter = DataAdapterFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
             DatabaseModule.DataSet = DataSetFactory.Invoke()
             Dim intFill As Integer = DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
-            dtSettings = WarehouseHolder.Run(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(5396))
+            dtSettings = TableAtIndexGetter.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(5396))
             ' The setting is stored in RecordStore.Defaults.BarcodeSettings before the rows are
             ' checked or any layout is built.
             RecordStore.Defaults.BarcodeSettings = SelfHolder134.Run(InstanceHolder022.Run(RowAccessor.Run(CommentHolder.Run(dtSettings), ResourceReader.ReadInt32(5400)), StringTable2.GetString(10821)))
@@ -53,8 +53,8 @@ Partial Public Class frmBarcodeMain
             ' Every grid row is checked before anything is built. The first row whose cell is
             ' empty shows a message and ends the handler, so no layout is built and the panel
             ' stays as it was.
-            For intRow = ResourceReader.ReadInt32(5404) To KestrelHolder.GetLimit(grdPrintItem) - ResourceReader.ReadInt32(5408) Step ResourceReader.ReadInt32(5432)
-                blnCheck = OpalHolder.Invoke(CellValueReader.Run(InstanceHolder104.Run(InstanceHolder134.Run(NoddyHolder.Run(Holder41.Run(grdPrintItem), intRow)), ResourceReader.ReadInt32(5412))), "", ResourceReader.ReadInt32(5416) <> 0)
+            For intRow = ResourceReader.ReadInt32(5404) To RowCountReader.GetLimit(grdPrintItem) - ResourceReader.ReadInt32(5408) Step ResourceReader.ReadInt32(5432)
+                blnCheck = ValuesEqualChecker.Invoke(CellValueReader.Run(InstanceHolder104.Run(InstanceHolder134.Run(NoddyHolder.Run(Holder41.Run(grdPrintItem), intRow)), ResourceReader.ReadInt32(5412))), "", ResourceReader.ReadInt32(5416) <> 0)
                 If blnCheck Then
                     ' The message shows intRow plus an offset, not the raw loop index.
                     Dim oResult As System.Windows.Forms.DialogResult = MessageBoxPrompter.Invoke(InstanceHolder095.Invoke(StringTable2.GetString(10830), SelfHolder007.Invoke(intRow + ResourceReader.ReadInt32(5420)), StringTable2.GetString(10887)), StringTable2.GetString(3688), ResourceReader.ReadInt32(5424), ResourceReader.ReadInt32(5428))
@@ -70,7 +70,7 @@ Partial Public Class frmBarcodeMain
                         DateRangePicker.Run(oBarcodeA4)
                         BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeA4))
                     Case 1
-                        oBarcodeHorseA5 = EpochHolder.Invoke()
+                        oBarcodeHorseA5 = BarcodeHorseA5ReportFactory.Invoke()
                         DateRangePicker.Run(oBarcodeHorseA5)
                         BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeHorseA5))
                     Case 2
@@ -85,7 +85,7 @@ Partial Public Class frmBarcodeMain
             Catch ex As Exception
                 ' A failure while building a layout is only shown. Execution continues to the
                 ' panel switch.
-                Dim oResult As System.Windows.Forms.DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Run(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
+                Dim oResult As System.Windows.Forms.DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
             End Try
             ' This runs after the Try whether or not building the layout failed.
             ControlTabSelector.Invoke(pnlMain, btnPrint)
@@ -101,7 +101,7 @@ Partial Public Class frmBarcodeMain
 
     Private Sub ApplyFormDefaults(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ObjectDisposer.Invoke(Me)
-        XericHolder.Invoke(Me)
+        FormRedrawer.Invoke(Me)
     End Sub
 
     Private Sub ConfigureStandardMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA4.Click
@@ -131,7 +131,7 @@ Partial Public Class frmBarcodeMain
         Dim ptLocation As System.Drawing.Point
         ' Only the second and fourth modes move cmbAlignment. The standard and third modes leave
         ' it wherever it last was.
-        GoodsReceiptHolder.Invoke(ptLocation, ResourceReader.ReadInt32(5500), ResourceReader.ReadInt32(5504))
+        PointSetter.Invoke(ptLocation, ResourceReader.ReadInt32(5500), ResourceReader.ReadInt32(5504))
         ControlLocationSetter.Invoke(cmbTarget, ptLocation)
         ' lblAlignment was already set above in this handler. This later call is the one that
         ' stands.
@@ -166,7 +166,7 @@ Partial Public Class frmBarcodeMain
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5568) <> 0)
         Dim cmbTarget As System.Windows.Forms.ComboBox = cmbAlignment
         Dim ptLocation As System.Drawing.Point
-        GoodsReceiptHolder.Invoke(ptLocation, ResourceReader.ReadInt32(5572), ResourceReader.ReadInt32(5576))
+        PointSetter.Invoke(ptLocation, ResourceReader.ReadInt32(5572), ResourceReader.ReadInt32(5576))
         ControlLocationSetter.Invoke(cmbTarget, ptLocation)
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5580) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5584) <> 0)
@@ -176,7 +176,7 @@ Partial Public Class frmBarcodeMain
 
     Private Sub RefreshBarcodeGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemLoadData.Click
         SetupResultsGrid()
-        Dim colTarget As System.Windows.Forms.DataGridViewColumn = ColumnByNameGetter.Invoke(EquipmentHolder.Run(grdPrintItem), StringTable2.GetString(9452))
+        Dim colTarget As System.Windows.Forms.DataGridViewColumn = ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(grdPrintItem), StringTable2.GetString(9452))
         ColumnWidthSetter.Invoke(colTarget, ResourceReader.ReadInt32(5592))
         colTarget = DataGridViewColumnHolder.Column
         LoadBarcodeGrid(ResourceReader.ReadInt32(5596) <> 0)
@@ -186,6 +186,6 @@ Partial Public Class frmBarcodeMain
     Private Sub ApplyFormSettingsOnShown(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Same steps as ApplyFormDefaults. Change both together.
         ObjectDisposer.Invoke(Me)
-        XericHolder.Invoke(Me)
+        FormRedrawer.Invoke(Me)
     End Sub
 End Class

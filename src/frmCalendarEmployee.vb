@@ -48,7 +48,7 @@ Public Class frmCalendarEmployee
             dtblChargeNature.Rows.InsertAt(drChargeNature, 0)
             EmployeeCombo.SelectedIndex = 0
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, PayloadHolder.Payload)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, NothingHolder.Payload)
         End Try
     End Sub
     Private Sub OkButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OkButton.Click

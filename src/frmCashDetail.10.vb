@@ -30,7 +30,7 @@ Partial Public Class frmCashDetail
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11908)), ConstantTable.ReadInt32(11912))) Then headerText = StringTable2.GetString(3428)
         dayText = ""
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11916)), ConstantTable.ReadInt32(11920))) Then
-            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
+            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
             ' A count below the threshold is shifted up by a fixed amount before formatting,
             ' so the shown day value stays in the expected range.
             If dayCount < ConstantTable.ReadInt32(11928) Then dayCount = dayCount + ConstantTable.ReadInt32(11932)
@@ -41,7 +41,7 @@ Partial Public Class frmCashDetail
         decimals = CByte(ValueToDoubleConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11940)), ConstantTable.ReadInt32(11944)))))
         ' The period line is built before the branch because the query text in the total
         ' branch embeds it.
-        periodText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ConstantTable.ReadInt32(11948))
+        periodText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), ConstantTable.ReadInt32(11948))
         periodText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), periodText), ConstantTable.ReadInt32(11952))
         showTotal = TextToBooleanConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(11956)), ConstantTable.ReadInt32(11960))))
         ' This check runs twice. The first time it picks the figure query, and the second time
@@ -52,7 +52,7 @@ Partial Public Class frmCashDetail
             parts(ConstantTable.ReadInt32(11968)) = StringTable2.GetString(19186)
             parts(ConstantTable.ReadInt32(11972)) = periodText
             parts(ConstantTable.ReadInt32(11976)) = StringTable2.GetString(19362)
-            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
+            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(11924)))
             If dayCount < ConstantTable.ReadInt32(11928) Then dayCount = dayCount + ConstantTable.ReadInt32(11932)
             parts(ConstantTable.ReadInt32(11980)) = Formatter.Invoke(Formatter.Invoke(SelfHolder007.Invoke(dayCount), ConstantTable.ReadInt32(11936)), ConstantTable.ReadInt32(11984))
             parts(ConstantTable.ReadInt32(11988)) = StringTable2.GetString(19449)
@@ -98,7 +98,7 @@ Partial Public Class frmCashDetail
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12024)), ConstantTable.ReadInt32(12028))) Then headerText = StringTable2.GetString(3428)
         dayText = ""
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(table), ConstantTable.ReadInt32(12032)), ConstantTable.ReadInt32(12036))) Then
-            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(12040)))
+            dayCount = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(12040)))
             If dayCount < ConstantTable.ReadInt32(12044) Then dayCount = dayCount + ConstantTable.ReadInt32(12048)
             dayText = Formatter.Invoke(SelfHolder007.Invoke(dayCount), ConstantTable.ReadInt32(12052))
         End If
@@ -107,9 +107,9 @@ Partial Public Class frmCashDetail
         If showTotal Then
             ' This count is worked out even when the day row flag is false, so the total query
             ' always gets a day value, while dayText may still be empty.
-            totalDays = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(12072)))
+            totalDays = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ConstantTable.ReadInt32(12072)))
             If totalDays < ConstantTable.ReadInt32(12076) Then totalDays = totalDays + ConstantTable.ReadInt32(12080)
-            periodText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ConstantTable.ReadInt32(12084))
+            periodText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), ConstantTable.ReadInt32(12084))
             periodText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), periodText), ConstantTable.ReadInt32(12088))
             parts = StringArrayFactory.CreateStringArray(ConstantTable.ReadInt32(12092))
             parts(ConstantTable.ReadInt32(12096)) = StringTable2.GetString(20222)

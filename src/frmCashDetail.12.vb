@@ -20,11 +20,11 @@ Partial Public Class frmCashDetail
             Dim parts() As String
             If _hasPendingChanges Then
                 _savedId = NewPrimaryKeyGetter.Invoke(_dataBase, DayHolder.Invoke(StringTable2.GetString(21070), SelfHolder007.Invoke(RecordStore.Defaults.CompanyId)))
-                codeText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ResourceReader.ReadInt32(12208))), ResourceReader.ReadInt32(12212))
+                codeText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), ResourceReader.ReadInt32(12208))), ResourceReader.ReadInt32(12212))
                 DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(18980), SelfHolder007.Invoke(RecordStore.Defaults.CompanyId))
                 settingsTable = NumberingFormatReader.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(19067), StringTable2.GetString(19088), StringTable2.GetString(19107), StringTable2.GetString(19124), StringTable2.GetString(19145))
                 sequenceText = ""
-                sequenceNo = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(12216)))
+                sequenceNo = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(12216)))
                 If sequenceNo < ResourceReader.ReadInt32(12220) Then sequenceNo = sequenceNo + ResourceReader.ReadInt32(12224)
                 sequenceText = Formatter.Invoke(SelfHolder007.Invoke(sequenceNo), ResourceReader.ReadInt32(12228))
                 exists = TextToBooleanConverter.Invoke(SelfHolder134.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(settingsTable), ResourceReader.ReadInt32(12232)), ResourceReader.ReadInt32(12236))))
@@ -78,7 +78,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12404)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12408)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtClosingCash)))
                 parts(ResourceReader.ReadInt32(12412)) = StringTable2.GetString(22544)
-                parts(ResourceReader.ReadInt32(12416)) = StaffRoster.Invoke(RowanHolder.Invoke(Holder045.Invoke(txtDifference)))
+                parts(ResourceReader.ReadInt32(12416)) = StaffRoster.Invoke(LeadingNumberParser.Invoke(Holder045.Invoke(txtDifference)))
                 parts(ResourceReader.ReadInt32(12420)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12424)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtBalance)))
                 parts(ResourceReader.ReadInt32(12428)) = StringTable2.GetString(22544)
@@ -100,16 +100,16 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12496)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12500)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtNote2)), "'", "''")
                 parts(ResourceReader.ReadInt32(12504)) = StringTable2.GetString(22683)
-                parts(ResourceReader.ReadInt32(12508)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+                parts(ResourceReader.ReadInt32(12508)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12512)) = StringTable2.GetString(22676)
-                parts(ResourceReader.ReadInt32(12516)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+                parts(ResourceReader.ReadInt32(12516)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12520)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12524)) = SelfHolder007.Invoke(RecordStore.Flags.UserId)
                 parts(ResourceReader.ReadInt32(12528)) = StringTable2.GetString(22676)
                 parts(ResourceReader.ReadInt32(12532)) = SelfHolder007.Invoke(RecordStore.Flags.UserId)
                 parts(ResourceReader.ReadInt32(12536)) = StringTable2.GetString(21394)
                 DatabaseModule.SqlText = SharedHolder031.Invoke(parts)
-                ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+                SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
             Else
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12540))
                 parts(ResourceReader.ReadInt32(12544)) = StringTable2.GetString(22730)
@@ -133,7 +133,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12616)) = StringTable2.GetString(23159)
                 parts(ResourceReader.ReadInt32(12620)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtClosingCash)))
                 parts(ResourceReader.ReadInt32(12624)) = StringTable2.GetString(23206)
-                parts(ResourceReader.ReadInt32(12628)) = StaffRoster.Invoke(RowanHolder.Invoke(Holder045.Invoke(txtDifference)))
+                parts(ResourceReader.ReadInt32(12628)) = StaffRoster.Invoke(LeadingNumberParser.Invoke(Holder045.Invoke(txtDifference)))
                 parts(ResourceReader.ReadInt32(12632)) = StringTable2.GetString(23237)
                 parts(ResourceReader.ReadInt32(12636)) = StaffRoster.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtBalance)))
                 parts(ResourceReader.ReadInt32(12640)) = StringTable2.GetString(23270)
@@ -155,7 +155,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12708)) = StringTable2.GetString(23783)
                 parts(ResourceReader.ReadInt32(12712)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtNote2)), "'", "''")
                 parts(ResourceReader.ReadInt32(12716)) = StringTable2.GetString(23820)
-                parts(ResourceReader.ReadInt32(12720)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+                parts(ResourceReader.ReadInt32(12720)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12724)) = StringTable2.GetString(24034)
                 parts(ResourceReader.ReadInt32(12728)) = SelfHolder007.Invoke(RecordStore.Flags.UserId)
                 parts(ResourceReader.ReadInt32(12732)) = StringTable2.GetString(24069)
@@ -164,20 +164,20 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12744)) = SelfHolder007.Invoke(RecordStore.Defaults.CompanyId)
                 parts(ResourceReader.ReadInt32(12748)) = ""
                 DatabaseModule.SqlText = SharedHolder031.Invoke(parts)
-                ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+                SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
             End If
 
             If If(DatabaseModule.IsDataLoaded, 1, 0) = ResourceReader.ReadInt32(12752) Then
                 selectQuery = DayHolder.Invoke(StringTable2.GetString(24147), SlotHolder009.Invoke(_savedId))
-                command = PlanHolder.Invoke()
+                command = OleDbCommandFactory.Invoke()
                 CommandConnectionSetter.Invoke(command, DatabaseModule.Connection)
-                StatusBarHolder.Invoke(command, selectQuery)
+                CommandTextSetter.Invoke(command, selectQuery)
                 DatabaseModule.Reader = CommandReaderExecutor.Invoke(command)
                 found = ResourceReader.ReadInt32(12756) <> 0
                 Do While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
                     rowId = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248))))
-                    For rowIndex = ResourceReader.ReadInt32(12760) To KestrelHolder.GetLimit(grdDetails) - ResourceReader.ReadInt32(12764) Step ResourceReader.ReadInt32(12784)
-                        If OpalHolder.Invoke(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), rowIndex)), ResourceReader.ReadInt32(12768))), ResourceReader.ReadInt32(12772) <> 0) Then
+                    For rowIndex = ResourceReader.ReadInt32(12760) To RowCountReader.GetLimit(grdDetails) - ResourceReader.ReadInt32(12764) Step ResourceReader.ReadInt32(12784)
+                        If ValuesEqualChecker.Invoke(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), rowIndex)), ResourceReader.ReadInt32(12768))), ResourceReader.ReadInt32(12772) <> 0) Then
                             found = ResourceReader.ReadInt32(12776) <> 0
                             Exit For
                         End If
@@ -191,20 +191,20 @@ Partial Public Class frmCashDetail
                         parts(ResourceReader.ReadInt32(12808)) = SlotHolder009.Invoke(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                         parts(ResourceReader.ReadInt32(12812)) = ""
                         DatabaseModule.SqlText = SharedHolder031.Invoke(parts)
-                        ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+                        SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
                     End If
                 Loop
                 ReaderCloser.Invoke(DatabaseModule.Reader)
             End If
 
             DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(24399), SlotHolder009.Invoke(_savedId))
-            ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+            SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
 
-            For insertIndex = ResourceReader.ReadInt32(12816) To KestrelHolder.GetLimit(grdDetails) - ResourceReader.ReadInt32(12820) Step ResourceReader.ReadInt32(12852)
+            For insertIndex = ResourceReader.ReadInt32(12816) To RowCountReader.GetLimit(grdDetails) - ResourceReader.ReadInt32(12820) Step ResourceReader.ReadInt32(12852)
                 DatabaseModule.SqlText = SharedHolder062.Invoke(
-                    DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(
-                    DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(
-                    DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(DogwoodHolder.Invoke(
+                    TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(
+                    TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(
+                    TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(TextConcatenator.Invoke(
                         DayHolder.Invoke(DayHolder.Invoke(DayHolder.Invoke(StringTable2.GetString(24496), SlotHolder009.Invoke(_savedId)), StringTable2.GetString(24762)), StringTable2.GetString(232)),
                         Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12824))) & "", "'", "''")),
                         StringTable2.GetString(24767)),
@@ -227,10 +227,10 @@ Partial Public Class frmCashDetail
                         Replace(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), insertIndex)), ResourceReader.ReadInt32(12848))) & "", "'", "''")),
                         StringTable2.GetString(232)),
                         StringTable2.GetString(24774)))
-                ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+                SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
             Next
 
-            For updateIndex = ResourceReader.ReadInt32(12856) To KestrelHolder.GetLimit(grdDetails) - ResourceReader.ReadInt32(12860) Step ResourceReader.ReadInt32(12904)
+            For updateIndex = ResourceReader.ReadInt32(12856) To RowCountReader.GetLimit(grdDetails) - ResourceReader.ReadInt32(12860) Step ResourceReader.ReadInt32(12904)
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12864))
                 parts(ResourceReader.ReadInt32(12868)) = StringTable2.GetString(24777)
                 parts(ResourceReader.ReadInt32(12872)) = StaffRoster.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12876)))) - (ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12880)))) - ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12884))))))
@@ -238,18 +238,18 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12892)) = SlotHolder009.Invoke(ExpiryMonitor.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12896)))))
                 parts(ResourceReader.ReadInt32(12900)) = ""
                 DatabaseModule.SqlText = SharedHolder031.Invoke(parts)
-                ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+                SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
             Next
 
             DatabaseModule.LongValue = _savedId
             ReportContext.ActiveDocument.Instance = My.Forms.frmMessage
-            MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
+            ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
             DatabaseModule.IsLocked = ResourceReader.ReadInt32(12908) <> 0
             _hasPendingChanges = ResourceReader.ReadInt32(12912) <> 0
             ValueAssigner.Invoke(txtDescription, "")
         Catch ex As Exception
             If DatabaseModule.Reader IsNot Nothing AndAlso Not DatabaseModule.Reader.IsClosed Then ReaderCloser.Invoke(DatabaseModule.Reader)
-            MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(12916), MessageBoxButtons), CType(ResourceReader.ReadInt32(12920), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(12916), MessageBoxButtons), CType(ResourceReader.ReadInt32(12920), MessageBoxIcon))
         End Try
     End Sub
 End Class

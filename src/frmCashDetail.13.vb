@@ -41,11 +41,11 @@ Partial Public Class frmCashDetail
         If CheckedStateReader.Invoke(optBankTransaction) Then
             ' Each branch sets the same two grid columns, and each column's flag comes from its
             ' own stored value, four in total.
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(18470)), ResourceReader.ReadInt32(12944) <> 0)
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(17147)), ResourceReader.ReadInt32(12948) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgItem), StringTable2.GetString(18470)), ResourceReader.ReadInt32(12944) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgItem), StringTable2.GetString(17147)), ResourceReader.ReadInt32(12948) <> 0)
         Else
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(18470)), ResourceReader.ReadInt32(12952) <> 0)
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(17147)), ResourceReader.ReadInt32(12956) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgItem), StringTable2.GetString(18470)), ResourceReader.ReadInt32(12952) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgItem), StringTable2.GetString(17147)), ResourceReader.ReadInt32(12956) <> 0)
         End If
         ' The totals are recalculated after either branch, so switching between bank and cash
         ' always refreshes them.
@@ -170,9 +170,9 @@ Partial Public Class frmCashDetail
 
     Private Sub HandleAddClick2(sender As Object, e As EventArgs) Handles chkDetail.CheckedChanged
         If BoolConverter.Invoke(chkDetail) Then
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13116) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13116) <> 0)
         Else
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13120) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13120) <> 0)
         End If
         CalculateCashDetail()
     End Sub
@@ -191,7 +191,7 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub HandleDialogClosed(sender As Object, e As EventArgs)
-        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Current)
+        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Current)
     End Sub
 
 

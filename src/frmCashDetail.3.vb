@@ -27,23 +27,23 @@ Partial Class frmCashDetail
         AllowUserToDeleteRowsSetter.Invoke(grid, ResourceReader.ReadInt32(10388) <> 0)
         AllowUserToResizeRowsSetter.Invoke(grid, ResourceReader.ReadInt32(10392) <> 0)
         CheckHandler.Run(grid, ResourceReader.ReadInt32(10396) <> 0)
-        YellowthroatHolder.Run(grid, ResourceReader.ReadInt32(10400) <> 0)
+        ColumnReorderFlagSetter.Invoke(grid, ResourceReader.ReadInt32(10400) <> 0)
         ' CType from Integer to an Enum does not check the value against the defined members, so
         ' an undefined stored number passes through unchanged.
         GridSelectionModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(10404), DataGridViewSelectionMode))
         DataGridViewMultiSelectSetter.Invoke(grid, ResourceReader.ReadInt32(10408) <> 0)
         GridFontSetter.Invoke(grid, SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(10412)))
-        AgingHolder.Run(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(10416))
+        RowHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(10416))
         RowMinimumHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(10420))
         ColumnHeadersHeightSetter.Invoke(grid, ResourceReader.ReadInt32(10424))
-        IbexHolder.Run(grid, CType(ResourceReader.ReadInt32(10428), DataGridViewColumnHeadersHeightSizeMode))
+        ColumnHeadersHeightSizeModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(10428), DataGridViewColumnHeadersHeightSizeMode))
         AutoSizeColumnsModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(10432), DataGridViewAutoSizeColumnsMode))
         ColumnAutoResizer.Invoke(grid)
-        Support.SummaryPanel.Run(ShipmentHolder.Run(grid), SelectionColorGetter.Create())
+        Support.SummaryPanel.Run(RowHeadersCellStyleGetter.Invoke(grid), SelectionColorGetter.Create())
         Dim headerStyle As DataGridViewCellStyle = ShiftReports.Run(grid)
         Support.SummaryPanel.Run(headerStyle, HighlightColorGetter.Create())
         ShippingRates.Run(headerStyle, GiftWrapOptions.Create())
-        OnyxHolder.Run(headerStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(10436), CType(ResourceReader.ReadInt32(10440), FontStyle)))
+        CellStyleFontSetter.Invoke(headerStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(10436), CType(ResourceReader.ReadInt32(10440), FontStyle)))
         CellStyleBackColorSetter.Invoke(RowsDefaultCellStyleGetter.Invoke(grid), Color.Empty)
 
         ' Each factory result goes into a variable of a fixed type. TextBoxColumnFactory feeds the text
@@ -64,7 +64,7 @@ Partial Class frmCashDetail
         column13 = DoubleInputColumnFactory.Create()
         column14 = TextBoxColumnFactory.Create()
 
-        Dim columns As DataGridViewColumnCollection = EquipmentHolder.Run(Me.dgv)
+        Dim columns As DataGridViewColumnCollection = GridColumnsGetter.Invoke(Me.dgv)
         ' The array length and every slot index are stored values, so column order follows the
         ' stored indices rather than the variable numbers. If two indices are equal, the later
         ' column overwrites the earlier one. An index at or past the stored length throws
@@ -92,7 +92,7 @@ Partial Class frmCashDetail
         ' Column1 passes string 8966 to both calls. Every other column uses two different string
         ' entries.
         TillCounts.Run(column1, StringTable2.GetString(8966))
-        MilestoneHolder.Run(column1, ResourceReader.ReadInt32(10504) <> 0)
+        ColumnVisibilitySetter.Invoke(column1, ResourceReader.ReadInt32(10504) <> 0)
 
         ColumnNameSetter.Invoke(column2, StringTable2.GetString(8985))
         TillCounts.Run(column2, StringTable2.GetString(9336))
@@ -131,7 +131,7 @@ Partial Class frmCashDetail
         TillCounts.Run(column7, StringTable2.GetString(12001))
         CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Run(column7)), CType(ResourceReader.ReadInt32(10580), DataGridViewContentAlignment))
         CellAlignmentSetter.Invoke(MarginSetting.Run(column7), CType(ResourceReader.ReadInt32(10584), DataGridViewContentAlignment))
-        MilestoneHolder.Run(column7, ResourceReader.ReadInt32(10588) <> 0)
+        ColumnVisibilitySetter.Invoke(column7, ResourceReader.ReadInt32(10588) <> 0)
         OpeningBalance.Run(column7, ResourceReader.ReadInt32(10592) <> 0)
         ButtonGroup.Run(column7, ResourceReader.ReadDouble(10596))
         DoubleDefaultSetter.Run(column7, ResourceReader.ReadDouble(10604))
@@ -140,12 +140,12 @@ Partial Class frmCashDetail
         TillCounts.Run(column8, StringTable2.GetString(11949))
         CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Run(column8)), CType(ResourceReader.ReadInt32(10612), DataGridViewContentAlignment))
         CellAlignmentSetter.Invoke(MarginSetting.Run(column8), CType(ResourceReader.ReadInt32(10616), DataGridViewContentAlignment))
-        MilestoneHolder.Run(column8, ResourceReader.ReadInt32(10620) <> 0)
+        ColumnVisibilitySetter.Invoke(column8, ResourceReader.ReadInt32(10620) <> 0)
         OpeningBalance.Run(column8, ResourceReader.ReadInt32(10624) <> 0)
         ' Only the integer column takes these three extra Int32 values.
         IntegerColumnMinValueSetter.Invoke(column8, ResourceReader.ReadInt32(10628))
         LocaleSettings.Run(column8, ResourceReader.ReadInt32(10632))
-        ExchangeRateHolder.Run(column8, ResourceReader.ReadInt32(10636))
+        IntegerColumnIncrementSetter.Invoke(column8, ResourceReader.ReadInt32(10636))
 
         ColumnNameSetter.Invoke(column9, StringTable2.GetString(18595))
         TillCounts.Run(column9, StringTable2.GetString(13209))
@@ -164,20 +164,20 @@ Partial Class frmCashDetail
 
         ColumnNameSetter.Invoke(column11, StringTable2.GetString(18627))
         TillCounts.Run(column11, StringTable2.GetString(18640))
-        MilestoneHolder.Run(column11, ResourceReader.ReadInt32(10664) <> 0)
+        ColumnVisibilitySetter.Invoke(column11, ResourceReader.ReadInt32(10664) <> 0)
 
         ColumnNameSetter.Invoke(column12, StringTable2.GetString(18665))
         TillCounts.Run(column12, StringTable2.GetString(18678))
-        MilestoneHolder.Run(column12, ResourceReader.ReadInt32(10668) <> 0)
+        ColumnVisibilitySetter.Invoke(column12, ResourceReader.ReadInt32(10668) <> 0)
 
         ColumnNameSetter.Invoke(column13, StringTable2.GetString(18510))
         TillCounts.Run(column13, StringTable2.GetString(18699))
-        MilestoneHolder.Run(column13, ResourceReader.ReadInt32(10672) <> 0)
+        ColumnVisibilitySetter.Invoke(column13, ResourceReader.ReadInt32(10672) <> 0)
 
         ColumnNameSetter.Invoke(column14, StringTable2.GetString(18529))
         TillCounts.Run(column14, StringTable2.GetString(18720))
         OpeningBalance.Run(column14, ResourceReader.ReadInt32(10676) <> 0)
-        MilestoneHolder.Run(column14, ResourceReader.ReadInt32(10680) <> 0)
+        ColumnVisibilitySetter.Invoke(column14, ResourceReader.ReadInt32(10680) <> 0)
     End Sub
 
 End Class

@@ -17,7 +17,7 @@ Partial Public Class frmCashDetail
         Dim firstRow As Integer = Support.ConstantTable.ReadInt32(10912)
         Dim lineAmount As Double, deduction As Double, netValue As Double, ratio As Double, grossValue As Double, factor As Double
         ' The loop runs from firstRow up to and including lastRow.
-        Dim lastRow As Integer = Support.RoundingHolder.Invoke(Support.Holder41.Invoke(grdDetail)) - Support.ConstantTable.ReadInt32(10916)
+        Dim lastRow As Integer = Support.GridRowCountReader.Invoke(Support.Holder41.Invoke(grdDetail)) - Support.ConstantTable.ReadInt32(10916)
         rowIndex = firstRow
 
         While rowIndex <= lastRow
@@ -40,7 +40,7 @@ Partial Public Class frmCashDetail
 
             ' The running count is kept only as the text of txtCount. Each row reads it, adds to
             ' it and writes it back.
-            Support.SlotHolder075.Invoke(txtCount, Support.StaffRoster.Call(Support.RowanHolder.Call(Support.Holder045.Invoke(txtCount)) + Support.MemoryPool.Call(Support.ReportSourceResolver.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10960)))))))
+            Support.SlotHolder075.Invoke(txtCount, Support.StaffRoster.Call(Support.LeadingNumberParser.Invoke(Support.Holder045.Invoke(txtCount)) + Support.MemoryPool.Call(Support.ReportSourceResolver.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10960)))))))
 
             rowIndex = rowIndex + Support.ConstantTable.ReadInt32(10964)
 
@@ -74,7 +74,7 @@ Partial Public Class frmCashDetail
             Case 1
                 ' This value is overwritten on the next line before it is used.
                 ratio = Support.ConstantTable.ReadDouble(10992)
-                ratio = Support.ConstantTable.ReadDouble(11000) * Support.RowanHolder.Call(Support.Holder045.Invoke(txtPercent)) / (Support.ConstantTable.ReadDouble(11008) + Support.RowanHolder.Call(Support.Holder045.Invoke(txtPercent)))
+                ratio = Support.ConstantTable.ReadDouble(11000) * Support.LeadingNumberParser.Invoke(Support.Holder045.Invoke(txtPercent)) / (Support.ConstantTable.ReadDouble(11008) + Support.LeadingNumberParser.Invoke(Support.Holder045.Invoke(txtPercent)))
                 Support.SlotHolder075.Invoke(txtAdjustment, Support.SlotHolder026.Call((totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount))) * ratio / Support.ConstantTable.ReadDouble(11016), Support.StringTable2.GetString(9062)))
                 Support.SlotHolder075.Invoke(txtTotalAmount, Support.SlotHolder026.Call(totalAmount, Support.StringTable2.GetString(9062)))
                 ' The difference is formatted and parsed back, so netValue carries the displayed
@@ -83,24 +83,24 @@ Partial Public Class frmCashDetail
                 Support.SlotHolder075.Invoke(txtNetAmount, Support.SlotHolder026.Call(netValue + Support.DoubleConverter.Call(Support.Holder045.Invoke(txtAdjustment)), Support.StringTable2.GetString(9062)))
                 ' lblNetAmount mirrors txtNetAmount and is updated in modes 1 to 3 only, never in
                 ' mode 0.
-                Support.ModuleHolder.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
+                Support.ControlTextWriter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
 
             Case 2
-                Support.SlotHolder075.Invoke(txtAdjustment, Support.SlotHolder026.Call((totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount))) * Support.RowanHolder.Call(Support.Holder045.Invoke(txtPercent)) / Support.ConstantTable.ReadDouble(11024), Support.StringTable2.GetString(9062)))
+                Support.SlotHolder075.Invoke(txtAdjustment, Support.SlotHolder026.Call((totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount))) * Support.LeadingNumberParser.Invoke(Support.Holder045.Invoke(txtPercent)) / Support.ConstantTable.ReadDouble(11024), Support.StringTable2.GetString(9062)))
                 Support.SlotHolder075.Invoke(txtNetAmount, Support.SlotHolder026.Call(totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount)) + Support.DoubleConverter.Call(Support.Holder045.Invoke(txtAdjustment)), Support.StringTable2.GetString(9062)))
-                Support.ModuleHolder.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
+                Support.ControlTextWriter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
 
             Case 3
                 ' This value is overwritten on the next line before it is used.
                 factor = Support.ConstantTable.ReadDouble(11032)
-                factor = Support.RowanHolder.Call(Support.Holder045.Invoke(txtPercent)) / Support.ConstantTable.ReadDouble(11040)
+                factor = Support.LeadingNumberParser.Invoke(Support.Holder045.Invoke(txtPercent)) / Support.ConstantTable.ReadDouble(11040)
                 Support.SlotHolder075.Invoke(txtAdjustment, Support.SlotHolder026.Call((totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount))) * factor, Support.StringTable2.GetString(9062)))
                 Support.SlotHolder075.Invoke(txtTotalAmount, Support.SlotHolder026.Call(totalAmount, Support.StringTable2.GetString(9062)))
                 ' The gross is formatted and parsed back before the adjustment is subtracted, so
                 ' the net is built from the displayed gross.
                 grossValue = Support.DoubleConverter.Call(Support.SlotHolder026.Call(totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount)), Support.StringTable2.GetString(9062)))
                 Support.SlotHolder075.Invoke(txtNetAmount, Support.SlotHolder026.Call(grossValue - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtAdjustment)), Support.StringTable2.GetString(9062)))
-                Support.ModuleHolder.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
+                Support.ControlTextWriter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
 
         End Select
 

@@ -37,7 +37,7 @@ Partial Public Class frmCashDetail
 
         ' The starting value given to iLoop above is always replaced by this loop's own start
         ' value.
-        For iLoop = ResourceReader.ReadInt32(11232) To RoundingHolder.Invoke(Holder41.Invoke(dgvItems)) - ResourceReader.ReadInt32(11236) Step ResourceReader.ReadInt32(11280)
+        For iLoop = ResourceReader.ReadInt32(11232) To GridRowCountReader.Invoke(Holder41.Invoke(dgvItems)) - ResourceReader.ReadInt32(11236) Step ResourceReader.ReadInt32(11280)
             dOriginalAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11240))),
                                                                                                                    CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11244)))))
             ' Gross is summed before any discount, so it stays the undiscounted total whichever
@@ -95,14 +95,14 @@ Partial Public Class frmCashDetail
                 ' be filled first.
                 SlotHolder075.Invoke(txtVatAmount, StringTable2.GetString(10638))
                 SlotHolder075.Invoke(txtNetAmount, SlotHolder026.Invoke(dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount)) + DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
-                ModuleHolder.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
+                ControlTextWriter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
 
             Case 1
                 ' Always overwritten on the next line.
                 dVatPercent = ResourceReader.ReadDouble(11308)
                 ' The entered rate appears in both the numerator and the denominator, so the
                 ' result is not proportional to the entered rate.
-                dVatPercent = ResourceReader.ReadDouble(11316) * RowanHolder.Invoke(Holder045.Invoke(txtVatPercent)) / (ResourceReader.ReadDouble(11324) + RowanHolder.Invoke(Holder045.Invoke(txtVatPercent)))
+                dVatPercent = ResourceReader.ReadDouble(11316) * LeadingNumberParser.Invoke(Holder045.Invoke(txtVatPercent)) / (ResourceReader.ReadDouble(11324) + LeadingNumberParser.Invoke(Holder045.Invoke(txtVatPercent)))
                 SlotHolder075.Invoke(txtVatAmount, SlotHolder026.Invoke((dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount))) * dVatPercent / ResourceReader.ReadDouble(11332), StringTable2.GetString(9062)))
                 SlotHolder075.Invoke(txtGrossAmount, SlotHolder026.Invoke(dGrossTotal, StringTable2.GetString(9062)))
 
@@ -111,18 +111,18 @@ Partial Public Class frmCashDetail
                 ' VAT.
                 dBaseAmount = DoubleConverter.Invoke(SlotHolder026.Invoke(dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount)) - DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
                 SlotHolder075.Invoke(txtNetAmount, SlotHolder026.Invoke(dBaseAmount + DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
-                ModuleHolder.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
+                ControlTextWriter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
 
             Case 2
                 ' This mode adds VAT on top of the amount after cash discount.
-                SlotHolder075.Invoke(txtVatAmount, SlotHolder026.Invoke((dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount))) * RowanHolder.Invoke(Holder045.Invoke(txtVatPercent)) / ResourceReader.ReadDouble(11340), StringTable2.GetString(9062)))
+                SlotHolder075.Invoke(txtVatAmount, SlotHolder026.Invoke((dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount))) * LeadingNumberParser.Invoke(Holder045.Invoke(txtVatPercent)) / ResourceReader.ReadDouble(11340), StringTable2.GetString(9062)))
                 SlotHolder075.Invoke(txtNetAmount, SlotHolder026.Invoke(dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount)) + DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
-                ModuleHolder.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
+                ControlTextWriter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
 
             Case 3
                 ' Always overwritten on the next line.
                 dVatFactor = ResourceReader.ReadDouble(11348)
-                dVatFactor = RowanHolder.Invoke(Holder045.Invoke(txtVatPercent)) / ResourceReader.ReadDouble(11356)
+                dVatFactor = LeadingNumberParser.Invoke(Holder045.Invoke(txtVatPercent)) / ResourceReader.ReadDouble(11356)
                 ' Like the other modes, this one bases VAT on dNetPayableAmount, the sum after
                 ' line discounts, minus the cash discount. The cash discount box must be filled
                 ' before this line reads it.
@@ -135,7 +135,7 @@ Partial Public Class frmCashDetail
                 ' In this mode the VAT is subtracted from the amount after cash discount, so the
                 ' net shown ends up below that amount.
                 SlotHolder075.Invoke(txtNetAmount, SlotHolder026.Invoke(dInclusiveAmount - DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
-                ModuleHolder.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
+                ControlTextWriter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
         End Select
 
     End Sub

@@ -51,10 +51,10 @@ Partial Public Class frmCashMain
                 DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(32243), SlotHolder009.Apply(recordId))
                 ' The shared connection is opened only conditionally; the command below depends on
                 ' it.
-                If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(16388) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-                cmd = PlanHolder.Apply()
+                If CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(16388) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
+                cmd = OleDbCommandFactory.Invoke()
                 CommandConnectionSetter.Invoke(cmd, DatabaseModule.Connection)
-                StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
+                CommandTextSetter.Invoke(cmd, DatabaseModule.SqlText)
                 ' The reader lives in the shared DatabaseModule.Reader and is closed at 64, before
                 ' the next statements run.
                 DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmd)
@@ -69,23 +69,23 @@ Partial Public Class frmCashMain
                     ' Each reader row yields one statement, executed while the reader is still
                     ' open.
                     DatabaseModule.SqlText = SharedHolder031.Apply(parts)
-                    ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+                    SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
                 End While
                 Finally
                 ReaderCloser.Invoke(DatabaseModule.Reader)
                 End Try
                 sql = DayHolder.Apply(StringTable2.GetString(32478), SlotHolder009.Apply(recordId))
                 ' The second statement runs only when the first one reports success.
-                If ZincHolder.Invoke(_dataBase, sql) Then
+                If SqlStatementRunner.Invoke(_dataBase, sql) Then
                     sql = DayHolder.Apply(StringTable2.GetString(24399), SlotHolder009.Apply(recordId))
-                    ZincHolder.Invoke(_dataBase, sql)
+                    SqlStatementRunner.Invoke(_dataBase, sql)
                 End If
                 ' The grid row goes only after its database statements have run, and the count
                 ' label is then rebuilt from the grid.
                 BarcodeLabels.Invoke(CashGridView, rowHandle)
-                ModuleHolder.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(PanelRegistry.Invoke(CashGridView)), StringTable2.GetString(29550)))
+                ControlTextWriter.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(PanelRegistry.Invoke(CashGridView)), StringTable2.GetString(29550)))
                 ' This reads CountLabel's measures, so it must follow the text update above.
-                AddressHolder.Invoke(CountSuffixLabel, CompanyHolder.Invoke(CountLabel) + ControlWidthReader.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
+                ControlLeftSetter.Invoke(CountSuffixLabel, ControlLeftReader.Invoke(CountLabel) + ControlWidthReader.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
             Else
                 SM = SM + ResourceReader.ReadInt32(16420)
             End If

@@ -13,13 +13,13 @@ Partial Public Class frmCashMain
             LayoutSaver.Attach(Me)
         End If
         DatabaseModule.LongValue = ResourceReader.ReadInt32(14520)
-        ServiceChargeHolder.Attach(Me, ResourceReader.ReadInt32(14524) <> 0)
+        KeyPreviewSetter.Invoke(Me, ResourceReader.ReadInt32(14524) <> 0)
         DatabaseModule.IsLocked = ResourceReader.ReadInt32(14528) <> 0
     End Sub
 
     Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ObjectDisposer.Invoke(Me)
-        XericHolder.Apply(Me)
+        FormRedrawer.Invoke(Me)
     End Sub
 
     Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -28,15 +28,15 @@ Partial Public Class frmCashMain
         ' equal, only the earlier branch would ever run.
         Dim matched As Boolean = CInt(keyCode) = ResourceReader.ReadInt32(14532)
         If matched Then
-            InitializeCashSession(LedgerHolder.Apply(sender), e)
+            InitializeCashSession(BoxedValueCopier.Invoke(sender), e)
         Else
             matched = CInt(keyCode) = ResourceReader.ReadInt32(14536)
             If matched Then
-                LoadCashData(LedgerHolder.Apply(sender), e)
+                LoadCashData(BoxedValueCopier.Invoke(sender), e)
             Else
                 matched = CInt(keyCode) = ResourceReader.ReadInt32(14540)
                 If matched Then
-                    OnSaveClick(LedgerHolder.Apply(sender), e)
+                    OnSaveClick(BoxedValueCopier.Invoke(sender), e)
                 Else
                     matched = CInt(keyCode) = ResourceReader.ReadInt32(14544)
                     If matched Then
@@ -56,21 +56,21 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub InitializeLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        FuelHolder.Apply(LocaleHolder.Apply(StringTable2.GetString(538), ResourceReader.ReadSingle(14560), CType(ResourceReader.ReadInt32(14564), System.Drawing.FontStyle), CType(ResourceReader.ReadInt32(14568), System.Drawing.GraphicsUnit), CByte(ResourceReader.ReadInt32(14572))))
+        WindowFontHolder.Invoke(CharSetFontFactory.Invoke(StringTable2.GetString(538), ResourceReader.ReadSingle(14560), CType(ResourceReader.ReadInt32(14564), System.Drawing.FontStyle), CType(ResourceReader.ReadInt32(14568), System.Drawing.GraphicsUnit), CByte(ResourceReader.ReadInt32(14572))))
         ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(14576) <> 0)
-        VesperHolder.Attach(Me, ResourceReader.ReadInt32(14580) <> 0)
-        DrinkHolder.Attach(Me, ResourceReader.ReadInt32(14584) <> 0)
-        DimensionHolder.Attach(Me, CType(ResourceReader.ReadInt32(14588), System.Windows.Forms.FormBorderStyle))
-        CurrencyHolder.Attach(Me, StringTable2.GetString(27277))
+        MaximizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(14580) <> 0)
+        MinimizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(14584) <> 0)
+        FormBorderStyleSetter.Invoke(Me, CType(ResourceReader.ReadInt32(14588), System.Windows.Forms.FormBorderStyle))
+        WindowCaptionSetter.Attach(Me, StringTable2.GetString(27277))
         DatabaseModule.IsLocked = ResourceReader.ReadInt32(14592) <> 0
-        ModuleHolder.Attach(TxtSearch, "")
+        ControlTextWriter.Invoke(TxtSearch, "")
         ' The value is the sum of two values taken from TxtSearch plus a fixed amount, so
         ' TxtSearch must be set up before this line.
-        AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(TxtSearch) + ControlWidthReader.Invoke(TxtSearch) + ResourceReader.ReadInt32(14596))
+        ControlLeftSetter.Invoke(ChkSearchProduct, ControlLeftReader.Invoke(TxtSearch) + ControlWidthReader.Invoke(TxtSearch) + ResourceReader.ReadInt32(14596))
         Holder043.Attach(TxtProduct)
         ' FormLoad also calls this when IsLocked is set.
         ConfigureGridColumns()
-        DiscountRule.Attach(LabelX1, YearEndHolder.Apply())
+        DiscountRule.Attach(LabelX1, ControlFaceColorGetter.Invoke())
     End Sub
 
 End Class

@@ -10,7 +10,7 @@ Partial Public Class frmCashMain
         ' from the same state before summaries are added.
         GridRefresher.Invoke(grvGrupoProduct)
         CostCenters.Invoke(QuantityRounder.Invoke(grvGrupoProduct))
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15480) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15480) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15484))
 
         Dim secondColumn As GridColumn
@@ -19,20 +19,20 @@ Partial Public Class frmCashMain
         ' given the same name, or it totals a different field.
         firstColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(18436))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), ResourceReader.ReadInt32(15488))
-        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), StringTable2.GetString(31600))
-        Dim firstGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
+        SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), StringTable2.GetString(31600))
+        Dim firstGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
 
         secondColumn = GridColumnFactory.Invoke()
         secondColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27700))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), ResourceReader.ReadInt32(15496))
-        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), StringTable2.GetString(31518))
-        Dim secondGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
+        SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), StringTable2.GetString(31518))
+        Dim secondGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
 
         Dim thirdColumn As GridColumn = GridColumnFactory.Invoke()
         thirdColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(17092))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), ResourceReader.ReadInt32(15504))
-        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), StringTable2.GetString(31559))
-        Dim thirdGroupItem As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
+        SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), StringTable2.GetString(31559))
+        Dim thirdGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
     End Sub
 
     Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles btnClose.Click
@@ -47,14 +47,14 @@ Partial Public Class frmCashMain
         ' to the main window and the other setup calls run only for a new form.
         If ReminderQueue.InvokeStatic().OfType(Of frmCashDetail)().Any() Then
             Dim detail As frmCashDetail = ReportContext.ActiveDocument.CashDetail
-            ServiceChargeHolder.Invoke(detail, ResourceReader.ReadInt32(15512) <> 0)
+            KeyPreviewSetter.Invoke(detail, ResourceReader.ReadInt32(15512) <> 0)
             CashDetailFormHolder.Form = detail
         Else
             Dim frm As frmCashDetail = ReportContext.ActiveDocument.CashDetail
             AboutBox.Invoke(frm, ReportContext.ActiveDocument.MainWindow)
-            ServiceChargeHolder.Invoke(frm, ResourceReader.ReadInt32(15516) <> 0)
+            KeyPreviewSetter.Invoke(frm, ResourceReader.ReadInt32(15516) <> 0)
             TerminalLock.Invoke(frm, ResourceReader.ReadInt32(15520))
-            HotelHolder.Invoke(frm)
+            WindowShower.Invoke(frm)
             CashDetailFormHolder.Form = frm
         End If
     End Sub
@@ -88,19 +88,19 @@ Partial Public Class frmCashMain
             If If(BoolConverter.Invoke(chkGroup), 1, 0) = ResourceReader.ReadInt32(15544) Then
                 GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15548) <> 0, ResourceReader.ReadInt32(15552)))
                 ConfigureGridColumns()
-                ItemsLayoutHolder.Invoke(Me)
+                ControlLayoutRefresher.Invoke(Me)
             Else
                 GridBinder.Invoke(grdCash, LoadCashTable(ResourceReader.ReadInt32(15556) <> 0, ResourceReader.ReadInt32(15560)))
                 ConfigureCashGrid()
-                TamarackHolder.Invoke(Me)
+                BoundWindowRefresher.Invoke(Me)
             End If
         Catch ex As Exception
-            RoomHolder.InvokeStatic(DayHolder.InvokeStatic(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15564), ResourceReader.ReadInt32(15568))
+            MessageBoxShower.Invoke(DayHolder.InvokeStatic(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15564), ResourceReader.ReadInt32(15568))
         End Try
     End Sub
 
     Private Sub LoadCashData(sender As Object, e As EventArgs) Handles itemEdit.Click
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
         Else
             Try
                 _lastRecordCount = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grvGrupoProduct, FocusedRowHandleReader.Invoke(grvGrupoProduct), CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27322)))))
@@ -111,7 +111,7 @@ Partial Public Class frmCashMain
                 ' The view is checked again after IsExported is set, and this second check can
                 ' still stop the detail form from opening.
                 DatabaseModule.IsExported = ResourceReader.ReadInt32(15584) <> 0
-                If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCash))) = ResourceReader.ReadInt32(15588) Then
+                If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15588) Then
                     Return
                 End If
                 ' These values apply only while ShowCashDetail runs; both flags are assigned again
@@ -125,7 +125,7 @@ Partial Public Class frmCashMain
                     DatabaseModule.IsLocked = ResourceReader.ReadInt32(15604) <> 0
                 End Try
             Catch ex As Exception
-                RoomHolder.InvokeStatic(DayHolder.InvokeStatic(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15564), ResourceReader.ReadInt32(15568))
+                MessageBoxShower.Invoke(DayHolder.InvokeStatic(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15564), ResourceReader.ReadInt32(15568))
             End Try
         End If
     End Sub
@@ -139,19 +139,19 @@ Partial Public Class frmCashMain
                 LoginValidator.Invoke(e, ResourceReader.ReadInt32(15624) <> 0)
                 ' The text is rewritten before the grid reload, with the matched substrings
                 ' replaced by empty strings.
-                SlotHolder075.Invoke(txtobser, PolicyHolder.Invoke(PolicyHolder.Invoke(FiscalYearHolder.InvokeStatic(SelfHolder042.InvokeStatic(Holder045.Invoke(txtobser)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(15628), ResourceReader.ReadInt32(15632), ResourceReader.ReadInt32(15636)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
+                SlotHolder075.Invoke(txtobser, TextReplacer.Invoke(TextReplacer.Invoke(FiscalYearHolder.InvokeStatic(SelfHolder042.InvokeStatic(Holder045.Invoke(txtobser)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(15628), ResourceReader.ReadInt32(15632), ResourceReader.ReadInt32(15636)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
                 Try
                     If If(BoolConverter.Invoke(chkGroup), 1, 0) = ResourceReader.ReadInt32(15640) Then
                         GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15644) <> 0, ResourceReader.ReadInt32(15648)))
                         ConfigureGridColumns()
-                        ItemsLayoutHolder.Invoke(Me)
+                        ControlLayoutRefresher.Invoke(Me)
                     Else
                         GridBinder.Invoke(grdCash, LoadCashTable(ResourceReader.ReadInt32(15652) <> 0, ResourceReader.ReadInt32(15656)))
                         ConfigureCashGrid()
-                        TamarackHolder.Invoke(Me)
+                        BoundWindowRefresher.Invoke(Me)
                     End If
                 Catch ex As Exception
-                    RoomHolder.InvokeStatic(DayHolder.InvokeStatic(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15660), ResourceReader.ReadInt32(15664))
+                    MessageBoxShower.Invoke(DayHolder.InvokeStatic(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15660), ResourceReader.ReadInt32(15664))
                 End Try
             End If
         End If
@@ -170,7 +170,7 @@ Partial Public Class frmCashMain
         ' This always loads the cash items path, whatever the state of chkGroup.
         GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15676) <> 0, ResourceReader.ReadInt32(15680)))
         ConfigureGridColumns()
-        ItemsLayoutHolder.Invoke(Me)
+        ControlLayoutRefresher.Invoke(Me)
         ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15684) <> 0)
     End Sub
 End Class

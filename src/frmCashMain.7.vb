@@ -9,7 +9,7 @@ Partial Public Class frmCashMain
 
     Private Sub OnCalculateSummaryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowTotalsInformationSort.Click
         ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmCalendar
-        Dim rst As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        Dim rst As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
         Dim firstItem, secondItem As GridGroupSummaryItem
         Dim bFlag As Boolean = (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(15688))
 
@@ -32,17 +32,17 @@ Partial Public Class frmCashMain
             firstItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(firstItem, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(firstItem, CType(ResourceReader.ReadInt32(15712), SummaryItemType))
-            ScheduleHolder.Invoke(firstItem, StringTable2.GetString(31885))
-            Dim firstIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), firstItem)
+            SummaryDisplayFormatSetter.Invoke(firstItem, StringTable2.GetString(31885))
+            Dim firstIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), firstItem)
 
             secondItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(secondItem, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(secondItem, CType(ResourceReader.ReadInt32(15716), SummaryItemType))
-            ScheduleHolder.Invoke(secondItem, StringTable2.GetString(31930))
+            SummaryDisplayFormatSetter.Invoke(secondItem, StringTable2.GetString(31930))
             ' Only the second item is also tied to a column object; the first gets its column by
             ' name alone.
-            QuarryHolder.Invoke(secondItem, CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27584)))
-            Dim secondIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), secondItem)
+            GroupFooterColumnSetter.Invoke(secondItem, CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27584)))
+            Dim secondIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), secondItem)
         End If
     End Sub
 
@@ -82,12 +82,12 @@ Partial Public Class frmCashMain
                     ' expected result.
                     If bFlag Then
                         DatabaseModule.SqlText = DayHolder.Run(StringTable2.GetString(32243), SlotHolder009.Run(nSqlId))
-                        bFlag = (CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(15752))
+                        bFlag = (CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(15752))
                         ' The command built next uses this same connection.
                         If bFlag Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-                        Cmm = PlanHolder.Run()
+                        Cmm = OleDbCommandFactory.Invoke()
                         CommandConnectionSetter.Invoke(Cmm, DatabaseModule.Connection)
-                        StatusBarHolder.Invoke(Cmm, DatabaseModule.SqlText)
+                        CommandTextSetter.Invoke(Cmm, DatabaseModule.SqlText)
                         DatabaseModule.Reader = CommandReaderExecutor.Invoke(Cmm)
 
                         ' Each row gives one update statement, run through _dataBase while the
@@ -105,7 +105,7 @@ Partial Public Class frmCashMain
                             ' statement.
                             sNewCmm(ResourceReader.ReadInt32(15776)) = ""
                             DatabaseModule.SqlText = SharedHolder031.Run(sNewCmm)
-                            Dim bExecuted As Boolean = ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText)
+                            Dim bExecuted As Boolean = SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
                         End While
 
                         Finally
@@ -113,19 +113,19 @@ Partial Public Class frmCashMain
                         ReaderCloser.Invoke(DatabaseModule.Reader)
                         End Try
                         sQuery = DayHolder.Run(StringTable2.GetString(32478), SlotHolder009.Run(nSqlId))
-                        bFlag = ZincHolder.Invoke(_dataBase, sQuery)
+                        bFlag = SqlStatementRunner.Invoke(_dataBase, sQuery)
                         ' The second statement and the completion prompt run only if the first
                         ' statement reports success.
                         If bFlag Then
                             sQuery = DayHolder.Run(StringTable2.GetString(24399), SlotHolder009.Run(nSqlId))
-                            Dim bDone As Boolean = ZincHolder.Invoke(_dataBase, sQuery)
-                            Dim rsDone As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
+                            Dim bDone As Boolean = SqlStatementRunner.Invoke(_dataBase, sQuery)
+                            Dim rsDone As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
                         End If
                         BarcodeLabels.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook))
-                        ModuleHolder.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(PanelRegistry.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
+                        ControlTextWriter.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(PanelRegistry.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
                         ' picStatus is placed from two values read off lblStatus plus a fixed
                         ' offset, so this must run after the label text is set.
-                        AddressHolder.Invoke(picStatus, CompanyHolder.Invoke(lblStatus) + ControlWidthReader.Invoke(lblStatus) + ResourceReader.ReadInt32(15780))
+                        ControlLeftSetter.Invoke(picStatus, ControlLeftReader.Invoke(lblStatus) + ControlWidthReader.Invoke(lblStatus) + ResourceReader.ReadInt32(15780))
                     End If
                 Catch exc As Exception
                     NavigationBar.Run(exc)
@@ -138,7 +138,7 @@ Partial Public Class frmCashMain
 
     Private Sub OnResetClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowGroupingSort.Click
         ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmCalendar
-        Dim rst As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        Dim rst As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
 
         ' Reloading happens only when the database check does not match; otherwise the prompt
         ' above is the only effect.

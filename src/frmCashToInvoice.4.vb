@@ -11,7 +11,7 @@ Partial Public Class frmCashToInvoice
         Dim answer As Byte
         ' The same view check runs again after confirmation; when it matches, nothing in this
         ' method runs.
-        Dim condition As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18388)
+        Dim condition As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18388)
         If condition Then
         Else
             ' Read from the row and column picked by index 18392 and converted to Long, so a
@@ -31,7 +31,7 @@ Partial Public Class frmCashToInvoice
             If condition Then
                 ' Checked again after the prompt, so the module flags are left unchanged if the
                 ' view state changed while the dialog was open.
-                If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18424) Then
+                If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18424) Then
                     Exit Sub
                 End If
                 ' All three module flags are set before the detail screen opens, so that screen
@@ -50,19 +50,19 @@ Partial Public Class frmCashToInvoice
         If CType(Support.ReminderQueue.Call(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
             Dim detailForm As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
             Dim answer As DialogResult = Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(38666), "", CType(Support.ConstantTable.ReadInt32(18440), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18444), MessageBoxIcon))
-            Support.ServiceChargeHolder.Invoke(detailForm, Support.ConstantTable.ReadInt32(18448) <> 0)
+            Support.KeyPreviewSetter.Invoke(detailForm, Support.ConstantTable.ReadInt32(18448) <> 0)
             detailForm = Support.InvoiceDetailFormHolder.EmptyInvoice
         Else
             Support.ReportContext.ActiveDocument.Instance = My.Forms.frmMessage
-            Dim dialogAnswer As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.Instance)
+            Dim dialogAnswer As DialogResult = Support.ModalDialogShower.Invoke(Support.ReportContext.ActiveDocument.Instance)
             ' This form closes before the new detail screen is parented, docked and shown.
             Support.PendingEventsProcessor.Execute()
             Support.FormCloser.Invoke(Me)
             Dim newForm As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
             Support.AboutBox.Invoke(newForm, Support.ReportContext.ActiveDocument.MainForm)
-            Support.ServiceChargeHolder.Invoke(newForm, Support.ConstantTable.ReadInt32(18452) <> 0)
+            Support.KeyPreviewSetter.Invoke(newForm, Support.ConstantTable.ReadInt32(18452) <> 0)
             Support.TerminalLock.Invoke(newForm, CType(Support.ConstantTable.ReadInt32(18456), DockStyle))
-            Support.HotelHolder.Invoke(newForm)
+            Support.WindowShower.Invoke(newForm)
             newForm = Support.InvoiceDetailFormHolder.EmptyInvoice
         End If
     End Sub
@@ -77,7 +77,7 @@ Partial Public Class frmCashToInvoice
     Private Sub ConvertCashToInvoiceFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddByCash.Click
         ' Same view check as the conversion itself, so a menu click on an empty state does
         ' nothing.
-        If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
+        If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
         Else
             ConvertCashToInvoice(Support.ReportSourceResolver.Call(sender), e)
         End If
@@ -141,14 +141,14 @@ Partial Public Class frmCashToInvoice
             Dim firstItem As GridGroupSummaryItem = Support.GroupSummaryItemFactory.Invoke()
             Support.SummaryFieldNameSetter.Invoke(firstItem, Support.StringTable2.GetString(17178))
             Support.SummaryTypeSetter.Invoke(firstItem, CType(Support.ConstantTable.ReadInt32(18584), SummaryItemType))
-            Dim firstIndex As Integer = Support.ItemHolder.Invoke(Support.QuantityRounder.Invoke(SplitsView), firstItem)
+            Dim firstIndex As Integer = Support.GroupSummaryItemAdder.Invoke(Support.QuantityRounder.Invoke(SplitsView), firstItem)
             Dim secondItem As GridGroupSummaryItem = Support.GroupSummaryItemFactory.Invoke()
             Support.SummaryFieldNameSetter.Invoke(secondItem, Support.StringTable2.GetString(27584))
             Support.SummaryTypeSetter.Invoke(secondItem, CType(Support.ConstantTable.ReadInt32(18588), SummaryItemType))
             ' Only the second item gets a display format and is tied to its own column.
-            Support.ScheduleHolder.Invoke(secondItem, Support.StringTable2.GetString(31930))
-            Support.QuarryHolder.Invoke(secondItem, Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(27584)))
-            Dim secondIndex As Integer = Support.ItemHolder.Invoke(Support.QuantityRounder.Invoke(SplitsView), secondItem)
+            Support.SummaryDisplayFormatSetter.Invoke(secondItem, Support.StringTable2.GetString(31930))
+            Support.GroupFooterColumnSetter.Invoke(secondItem, Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(27584)))
+            Dim secondIndex As Integer = Support.GroupSummaryItemAdder.Invoke(Support.QuantityRounder.Invoke(SplitsView), secondItem)
         End If
     End Sub
 End Class

@@ -12,6 +12,6 @@ Partial Public Class frmCheckBill
 
     ''' <summary>Keeps the font the window sets up for itself while it loads.</summary>
     Private Sub SetFormFont(ByVal value As Font)
-        FuelHolder.Invoke(value)
+        WindowFontHolder.Invoke(value)
     End Sub
 End Class

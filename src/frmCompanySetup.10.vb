@@ -9,7 +9,7 @@ Partial Public Class frmCompanySetup
 #Region "Save Part"
     Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProvince.Click
         Support.DatabaseModule.Caption = Support.StringTable2.GetString(62543)
-        Dim result As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.Prompt)
+        Dim result As DialogResult = Support.ModalDialogShower.Invoke(Support.ReportContext.ActiveDocument.Prompt)
         ' Lists are reloaded only when IsReaderOpen is true after the prompt. Otherwise the combo
         ' box is left as it was.
         If Support.DatabaseModule.IsReaderOpen Then
@@ -35,7 +35,7 @@ Partial Public Class frmCompanySetup
         ' The key code is compared with a stored constant. On a match the event receives a fixed
         ' flag, and SlotHolder130 runs with the same string the field handlers use.
         If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ResourceReader.ReadInt32(31752) Then
-            Support.SwiftHolder.Invoke(e, Support.ResourceReader.ReadInt32(31756) <> 0)
+            Support.SuppressKeyPressSetter.Invoke(e, Support.ResourceReader.ReadInt32(31756) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         End If
     End Sub
@@ -126,18 +126,18 @@ Partial Public Class frmCompanySetup
         Support.DialogFileNameSetter.Invoke(dialog, Support.DatabaseModule.MessageText)
         Support.FileDialogTitleSetter.Invoke(dialog, Support.StringTable2.GetString(62890))
         Support.ReorderRules.Invoke(dialog, Support.StringTable2.GetString(62917))
-        Support.HeaderHolder.Invoke(dialog, Support.ResourceReader.ReadInt32(31824))
+        Support.FileDialogFilterIndexSetter.Invoke(dialog, Support.ResourceReader.ReadInt32(31824))
         Support.ReportFilter.Invoke(dialog, Support.ResourceReader.ReadInt32(31828) <> 0)
         Dim messageParts As String()
         ' Nothing changes unless the dialog result equals the stored constant.
-        If CInt(Support.BranchHolder.Invoke(dialog)) = Support.ResourceReader.ReadInt32(31832) Then
+        If CInt(Support.DialogShower.Invoke(dialog)) = Support.ResourceReader.ReadInt32(31832) Then
             ' _imagePath takes the chosen file before any check. Each rejection below restores
             ' _previousImagePath and exits, so a failed pick leaves the earlier path in place.
             ' Neither handler in this file updates _previousImagePath.
-            _imagePath = Support.AuditHolder.Invoke(dialog)
+            _imagePath = Support.FileDialogFileNameReader.Invoke(dialog)
             ' The type check reads the dialog path again; here it holds the same value as
             ' _imagePath.
-            If If(Support.StringDateHelpers.IsValidImageFile(Support.AuditHolder.Invoke(dialog)), 1, 0) = Support.ResourceReader.ReadInt32(31836) Then
+            If If(Support.StringDateHelpers.IsValidImageFile(Support.FileDialogFileNameReader.Invoke(dialog)), 1, 0) = Support.ResourceReader.ReadInt32(31836) Then
                 Dim invalidResult As DialogResult = Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(63042), Support.StringTable2.GetString(3688),
                                                                               CType(Support.ResourceReader.ReadInt32(31840), MessageBoxButtons),
                                                                               CType(Support.ResourceReader.ReadInt32(31844), MessageBoxIcon))
@@ -149,9 +149,9 @@ Partial Public Class frmCompanySetup
             fileInfo = Support.FileInfoFactory.Run(_imagePath)
             ' The limit test and the figure shown in the message divide the file size by
             ' separately stored constants. Changing one does not change the other.
-            If Support.CostCenterHolder.Invoke(fileInfo) / Support.ResourceReader.ReadDouble(31848) > Support.ResourceReader.ReadDouble(31856) Then
+            If Support.FileSizeReader.Invoke(fileInfo) / Support.ResourceReader.ReadDouble(31848) > Support.ResourceReader.ReadDouble(31856) Then
                 Dim sizeResult As DialogResult = Support.MessageBoxPrompter.Invoke(Support.InstanceHolder095.Run(Support.StringTable2.GetString(63159),
-                                                                           Support.SlotHolder026.Run(Support.CostCenterHolder.Invoke(fileInfo) / Support.ResourceReader.ReadDouble(31864), Support.StringTable2.GetString(63210)),
+                                                                           Support.SlotHolder026.Run(Support.FileSizeReader.Invoke(fileInfo) / Support.ResourceReader.ReadDouble(31864), Support.StringTable2.GetString(63210)),
                                                                            Support.StringTable2.GetString(63221)),
                                                                            Support.StringTable2.GetString(3923),
                                                                            CType(Support.ResourceReader.ReadInt32(31872), MessageBoxButtons),
@@ -162,14 +162,14 @@ Partial Public Class frmCompanySetup
             logoImage = Support.SelfHolder013.Run(_imagePath)
             ' And, not AndAlso, evaluates both measures. The image is rejected only when both
             ' exceed their limits, so one oversized measure on its own passes.
-            If Support.ImageWidthReader.Invoke(logoImage) > Support.ResourceReader.ReadInt32(31880) And Support.FjordHolder.Invoke(logoImage) > Support.ResourceReader.ReadInt32(31884) Then
+            If Support.ImageWidthReader.Invoke(logoImage) > Support.ResourceReader.ReadInt32(31880) And Support.ImageHeightReader.Invoke(logoImage) > Support.ResourceReader.ReadInt32(31884) Then
                 ' Each part is placed by a stored index, so the message order follows those
                 ' constants, not the order of these lines.
                 messageParts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(31888))
                 messageParts(Support.ResourceReader.ReadInt32(31892)) = Support.StringTable2.GetString(63292)
                 messageParts(Support.ResourceReader.ReadInt32(31896)) = Support.SlotHolder026.Run(Support.ImageWidthReader.Invoke(logoImage), Support.StringTable2.GetString(63210))
                 messageParts(Support.ResourceReader.ReadInt32(31900)) = Support.StringTable2.GetString(63353)
-                messageParts(Support.ResourceReader.ReadInt32(31904)) = Support.SlotHolder026.Run(Support.FjordHolder.Invoke(logoImage), Support.StringTable2.GetString(63210))
+                messageParts(Support.ResourceReader.ReadInt32(31904)) = Support.SlotHolder026.Run(Support.ImageHeightReader.Invoke(logoImage), Support.StringTable2.GetString(63210))
                 messageParts(Support.ResourceReader.ReadInt32(31908)) = Support.StringTable2.GetString(63392)
                 Dim dimensionResult As DialogResult = Support.MessageBoxPrompter.Invoke(Support.SharedHolder031.Run(messageParts), Support.StringTable2.GetString(3923),
                                                                                 CType(Support.ResourceReader.ReadInt32(31912), MessageBoxButtons),

@@ -100,9 +100,9 @@ Partial Public Class frmCompanySetup
             lParts(ResourceReader.ReadInt32(30596)) = StringTable2.GetString(22544)
             lParts(ResourceReader.ReadInt32(30600)) = Replace(BuildSettingText(), "'", "''")
             lParts(ResourceReader.ReadInt32(30604)) = StringTable2.GetString(22676)
-            lParts(ResourceReader.ReadInt32(30608)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+            lParts(ResourceReader.ReadInt32(30608)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             lParts(ResourceReader.ReadInt32(30612)) = StringTable2.GetString(22676)
-            lParts(ResourceReader.ReadInt32(30616)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+            lParts(ResourceReader.ReadInt32(30616)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             lParts(ResourceReader.ReadInt32(30620)) = StringTable2.GetString(22676)
             lParts(ResourceReader.ReadInt32(30624)) = SelfHolder007.Invoke(RecordStore.Flags.UserId)
             lParts(ResourceReader.ReadInt32(30628)) = StringTable2.GetString(22676)
@@ -302,7 +302,7 @@ Partial Public Class frmCompanySetup
             lParts(ResourceReader.ReadInt32(31432)) = StringTable2.GetString(61292)
             lParts(ResourceReader.ReadInt32(31436)) = FlagTextConverter.Invoke(CheckBoxToByte(chkOption14))
             lParts(ResourceReader.ReadInt32(31440)) = StringTable2.GetString(61327)
-            lParts(ResourceReader.ReadInt32(31444)) = DateFormatter.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(22572))
+            lParts(ResourceReader.ReadInt32(31444)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             lParts(ResourceReader.ReadInt32(31448)) = StringTable2.GetString(61368)
             lParts(ResourceReader.ReadInt32(31452)) = SelfHolder007.Invoke(RecordStore.Flags.UserId)
             lParts(ResourceReader.ReadInt32(31456)) = StringTable2.GetString(61405)
@@ -311,8 +311,8 @@ Partial Public Class frmCompanySetup
             DatabaseModule.SqlText = SharedHolder031.Invoke(lParts)
         End If
 
-        If ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText) Then
-            MeterHolder.Invoke(ReportContext.ActiveDocument.Message)
+        If SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText) Then
+            ModalDialogShower.Invoke(ReportContext.ActiveDocument.Message)
         End If
 
         DatabaseModule.LoadSettings()

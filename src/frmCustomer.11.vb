@@ -96,7 +96,7 @@ Partial Public Class frmCustomer
         Dim ex As Exception
 
         ' Nothing happens unless the grid check passes.
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomer))) = ConstantTable.GetValue(38992) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomer))) = ConstantTable.GetValue(38992) Then
         Else
             ' Rows whose value in this column equals the configured value are never deleted.
             If ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(38996)), StringTable2.GetString(14184))) = ConstantTable.GetValue(39000) Then
@@ -123,7 +123,7 @@ Partial Public Class frmCustomer
                     Exit Sub
                 End If
             Catch ex
-                MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ConstantTable.GetValue(39036), MessageBoxButtons), CType(ConstantTable.GetValue(39040), MessageBoxIcon))
+                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ConstantTable.GetValue(39036), MessageBoxButtons), CType(ConstantTable.GetValue(39040), MessageBoxIcon))
                 Exit Sub
             End Try
 
@@ -132,9 +132,9 @@ Partial Public Class frmCustomer
             ans = CByte(DefaultButtonMessageBoxShower.Invoke(DayHolder.Execute(StringTable2.GetString(74505), sCoName), StringTable2.GetString(32208), CType(ConstantTable.GetValue(39044), MessageBoxButtons), CType(ConstantTable.GetValue(39048), MessageBoxIcon), CType(ConstantTable.GetValue(39052), MessageBoxDefaultButton)))
             If ans = ConstantTable.GetValue(39056) Then
                 cmd = DayHolder.Execute(StringTable2.GetString(74594), SlotHolder009.Execute(lngCoId))
-                If ZincHolder.Invoke(_dataBase, cmd) Then
+                If SqlStatementRunner.Invoke(_dataBase, cmd) Then
                     ReportContext.ActiveDocument.MessageForm = My.Forms.frmMessage
-                    MeterHolder.Invoke(ReportContext.ActiveDocument.MessageForm)
+                    ModalDialogShower.Invoke(ReportContext.ActiveDocument.MessageForm)
                 End If
                 ' After a confirmed attempt the controls are reset whether or not the command
                 ' reported success. If the user declines, the form is left unchanged.
@@ -147,7 +147,7 @@ Partial Public Class frmCustomer
     End Sub
 
     Private Sub StartEditing(sender As Object, e As EventArgs) Handles cmdDelete.Click
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomer))) = ConstantTable.GetValue(39072) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomer))) = ConstantTable.GetValue(39072) Then
         Else
             Holder043.Invoke(grdCustomer)
             ' The handler runs before the controls switch to the editing state.

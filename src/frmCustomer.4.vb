@@ -12,7 +12,7 @@ Partial Public Class frmCustomer
         Dim iRowHandle As Integer
         Dim dtCustomer As DataTable
 
-        Dim bCheck As Boolean = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomers))) = ResourceReader.ReadInt32(37020)
+        Dim bCheck As Boolean = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomers))) = ResourceReader.ReadInt32(37020)
         If Not bCheck Then
             lSelectedId = ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomers, SelectedRowHandlesReader.Invoke(gvCustomers)(ResourceReader.ReadInt32(37024)), StringTable2.GetString(14184)))
             ' Stops with no message when either test holds, so the notice and the loading
@@ -28,13 +28,13 @@ Partial Public Class frmCustomer
                 MessageBoxPrompter.Invoke(StringTable2.GetString(67212), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(37040), MessageBoxButtons), CType(ResourceReader.ReadInt32(37044), MessageBoxIcon))
             Else
                 ' When chkNewEntry is checked, only txtId is touched and no record is read.
-                bCheck = TariffHolder.Invoke(chkNewEntry)
+                bCheck = CheckBoxCheckedReader.Invoke(chkNewEntry)
                 If bCheck Then
                     Holder043.Invoke(txtId)
                 Else
                     ' The row handle is read again and tested on its own, so this branch stops
                     ' before any query runs if the grid has no usable row.
-                    iRowHandle = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdCustomers)))
+                    iRowHandle = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomers)))
                     bCheck = (If(iRowHandle > ResourceReader.ReadInt32(37048), 1, 0) = ResourceReader.ReadInt32(37052))
                     If bCheck Then
                         Exit Sub
@@ -48,12 +48,12 @@ Partial Public Class frmCustomer
                     DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(67317), SlotHolder009.Execute(_customerId), StringTable2.GetString(68303))
                     ' DatabaseModule holds one shared connection, so its state is tested
                     ' before ConnectionOpener acts on it.
-                    bCheck = (CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(37064))
+                    bCheck = (CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(37064))
                     If bCheck Then ConnectionOpener.Invoke(DatabaseModule.Connection)
                     DatabaseModule.Adapter = DataAdapterFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
                     DatabaseModule.DataSet = DataSetFactory.Invoke()
                     DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
-                    dtCustomer = WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(37068))
+                    dtCustomer = TableAtIndexGetter.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(37068))
 
                     ' Every field reads from the same row of dtCustomer, each by its own
                     ' column name.

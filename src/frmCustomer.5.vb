@@ -65,10 +65,10 @@ Partial Public Class frmCustomer
         ' ctrlgrouppanel
         ctrlgrouppanel = Support.GridViewDirectCaster.CastToGridView(Support.MainViewGetter.Invoke(grdCustomerList))
         Support.DefaultAppearanceFontSetter.Create(Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37204)))
-        Support.DeliveryRoutes.Invoke(Support.DepartmentHolder.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37208) <> 0)
+        Support.DeliveryRoutes.Invoke(Support.ViewOptionsReader.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37208) <> 0)
         Support.GroupPanelShowSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37212) <> 0)
-        Support.SupplierHolder.Invoke(Support.AppointmentHolder.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37216) <> 0)
-        Support.TableOrders.Invoke(Support.AppointmentHolder.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37220) <> 0)
+        Support.FooterMenuFlagSetter.Invoke(Support.MenuOptionsReader.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37216) <> 0)
+        Support.TableOrders.Invoke(Support.MenuOptionsReader.Invoke(ctrlgrouppanel), Support.ResourceReader.ReadInt32(37220) <> 0)
 
         ' grdCustDetQuotationView
         Support.AutoWidthSetter.Invoke(grdCustDetQuotationView, Support.ResourceReader.ReadInt32(37224))
@@ -80,17 +80,17 @@ Partial Public Class frmCustomer
         Support.Holder032.Invoke(Support.FocusedRowAppearanceGetter.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37248)))
         Support.Holder032.Invoke(Support.SelectedRowAppearanceReader.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37252)))
         Support.Holder032.Invoke(Support.ImageCache.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView)), Support.SharedHolder015.Create(Support.StringTable2.GetString(538), Support.ResourceReader.ReadSingle(37256)))
-        Support.WeirHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37260) <> 0)
-        Support.TaxHolder.Invoke(Support.TextOptionsReader.Invoke(Support.RowAppearanceGetter.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView))), CType(Support.ResourceReader.ReadInt32(37264), WordWrap))
+        Support.RowIndicatorFlagSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37260) <> 0)
+        Support.WordWrapSetter.Invoke(Support.TextOptionsReader.Invoke(Support.RowAppearanceGetter.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView))), CType(Support.ResourceReader.ReadInt32(37264), WordWrap))
         ' DefaultBoolean has a third state, Default, which leaves the choice to the grid. The
         ' plain Boolean flags elsewhere can only be True or False.
-        Support.PagerHolder.Invoke(Support.DepartmentHolder.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37268), DefaultBoolean))
-        Support.HorizontalLinesSetter.Invoke(Support.DepartmentHolder.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37272), DefaultBoolean))
-        Support.TernHolder.Invoke(Support.DepartmentHolder.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37276) <> 0)
+        Support.VerticalLinesSetter.Invoke(Support.ViewOptionsReader.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37268), DefaultBoolean))
+        Support.HorizontalLinesSetter.Invoke(Support.ViewOptionsReader.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37272), DefaultBoolean))
+        Support.RowAutoHeightSetter.Invoke(Support.ViewOptionsReader.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37276) <> 0)
         Support.FocusRectStyleSetter.Invoke(grdCustDetQuotationView, CType(Support.ResourceReader.ReadInt32(37280), DrawFocusRectStyle))
         Support.UseFontSetter.Invoke(Support.BarcodeScanner.Invoke(Support.EvenRowAppearanceGetter.Invoke(Support.InstanceHolder092.Invoke(grdCustDetQuotationView))), Support.ResourceReader.ReadInt32(37284) <> 0)
-        Support.FocusedCellAppearanceSetter.Invoke(Support.QuailHolder.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37288) <> 0)
-        Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37292) <> 0)
+        Support.FocusedCellAppearanceSetter.Invoke(Support.SelectionOptionsReader.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37288) <> 0)
+        Support.FooterVisibilitySetter.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), Support.ResourceReader.ReadInt32(37292) <> 0)
         Support.GroupFooterModeSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(grdCustDetQuotationView), CType(Support.ResourceReader.ReadInt32(37296), GroupFooterShowMode))
     End Sub
 #End Region

@@ -126,10 +126,10 @@ Partial Public Class frmCustomer
         mainView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(CustomerGrid))
         DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37420)))
         currentView = mainView
-        DeliveryRoutes.Invoke(DepartmentHolder.Invoke(currentView), ResourceReader.ReadInt32(37424) <> 0)
+        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(currentView), ResourceReader.ReadInt32(37424) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(currentView), ResourceReader.ReadInt32(37428) <> 0)
-        SupplierHolder.Invoke(AppointmentHolder.Invoke(currentView), ResourceReader.ReadInt32(37432) <> 0)
-        TableOrders.Invoke(AppointmentHolder.Invoke(currentView), ResourceReader.ReadInt32(37436) <> 0)
+        FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(currentView), ResourceReader.ReadInt32(37432) <> 0)
+        TableOrders.Invoke(MenuOptionsReader.Invoke(currentView), ResourceReader.ReadInt32(37436) <> 0)
         currentView = SharedGridViewHolder.Grid
 
         targetView = CustomerView
@@ -146,19 +146,19 @@ Partial Public Class frmCustomer
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37472)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37476)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37480)))
-        WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(targetView), ResourceReader.ReadInt32(37484) <> 0)
+        RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(targetView), ResourceReader.ReadInt32(37484) <> 0)
         ' WordWrap, DefaultBoolean, DrawFocusRectStyle and GroupFooterShowMode are all cast from
         ' stored integers without range checks, so those stored values must be valid members.
-        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView))), CType(ResourceReader.ReadInt32(37488), WordWrap))
+        WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView))), CType(ResourceReader.ReadInt32(37488), WordWrap))
         ' With DefaultBoolean, Default leaves the view's own behaviour in place; only True or
         ' False overrides it.
-        PagerHolder.Invoke(DepartmentHolder.Invoke(targetView), CType(ResourceReader.ReadInt32(37492), DefaultBoolean))
-        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(targetView), CType(ResourceReader.ReadInt32(37496), DefaultBoolean))
-        TernHolder.Invoke(DepartmentHolder.Invoke(targetView), ResourceReader.ReadInt32(37500) <> 0)
+        VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(targetView), CType(ResourceReader.ReadInt32(37492), DefaultBoolean))
+        HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(targetView), CType(ResourceReader.ReadInt32(37496), DefaultBoolean))
+        RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(targetView), ResourceReader.ReadInt32(37500) <> 0)
         FocusRectStyleSetter.Invoke(targetView, CType(ResourceReader.ReadInt32(37504), DrawFocusRectStyle))
         UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView))), ResourceReader.ReadInt32(37508) <> 0)
-        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(targetView), ResourceReader.ReadInt32(37512) <> 0)
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(targetView), ResourceReader.ReadInt32(37516) <> 0)
+        FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(targetView), ResourceReader.ReadInt32(37512) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(targetView), ResourceReader.ReadInt32(37516) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(targetView), CType(ResourceReader.ReadInt32(37520), GroupFooterShowMode))
         targetView = SharedGridViewHolder.Grid
     End Sub

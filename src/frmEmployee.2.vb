@@ -6,25 +6,25 @@ Partial Public Class frmEmployee
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub HandleEmployeeLoad(sender As Object, e As EventArgs) Handles Me.Load
-        FuelHolder.Invoke(LocaleHolder.Invoke(StringTable2.GetString(538), ResourceReader.ReadSingle(41588), CType(ResourceReader.ReadInt32(41592), FontStyle), CType(ResourceReader.ReadInt32(41596), GraphicsUnit), CByte(ResourceReader.ReadInt32(41600))))
+        WindowFontHolder.Invoke(CharSetFontFactory.Invoke(StringTable2.GetString(538), ResourceReader.ReadSingle(41588), CType(ResourceReader.ReadInt32(41592), FontStyle), CType(ResourceReader.ReadInt32(41596), GraphicsUnit), CByte(ResourceReader.ReadInt32(41600))))
         If AppFlags.WorkspaceMode Then
             VisibleFlagSetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41604) <> 0)
-            VesperHolder.Apply(Me, ResourceReader.ReadInt32(41608) <> 0)
+            MaximizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41608) <> 0)
             ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41612) <> 0)
         Else
             TerminalLock.Apply(Me, CType(ResourceReader.ReadInt32(41616), DockStyle))
-            DimensionHolder.Apply(Me, CType(ResourceReader.ReadInt32(41620), FormBorderStyle))
+            FormBorderStyleSetter.Invoke(Me, CType(ResourceReader.ReadInt32(41620), FormBorderStyle))
             VisibleFlagSetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41624) <> 0)
             ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41628) <> 0)
-            VesperHolder.Apply(Me, ResourceReader.ReadInt32(41632) <> 0)
-            DrinkHolder.Apply(Me, ResourceReader.ReadInt32(41636) <> 0)
+            MaximizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41632) <> 0)
+            MinimizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41636) <> 0)
         End If
-        ModuleHolder.Apply(Me.lblActive, "")
+        ControlTextWriter.Invoke(Me.lblActive, "")
         Me.SetControlsEnabled(ResourceReader.ReadInt32(41640) <> 0)
-        DiscountRule.Apply(Me.pnlHeader, YearEndHolder.Invoke())
+        DiscountRule.Apply(Me.pnlHeader, ControlFaceColorGetter.Invoke())
     End Sub
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ObjectDisposer.Invoke(Me) : XericHolder.Invoke(Me)
+        ObjectDisposer.Invoke(Me) : FormRedrawer.Invoke(Me)
     End Sub
     Private Sub RefreshEmployeeList(Optional ByVal bysearch As Boolean = False, Optional ByVal FilterValue As Long = 0)
         DatabaseModule.SqlText = StringTable2.GetString(76141)
@@ -62,9 +62,9 @@ Partial Public Class frmEmployee
             DatabaseModule.SqlText = DayHolder.Invoke(DatabaseModule.SqlText, StringTable2.GetString(77460))
         End If
         Try
-            IsMatch = CInt(YewHolder.Apply(DatabaseModule.Connection)) = ResourceReader.ReadInt32(41716)
+            IsMatch = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(41716)
             If IsMatch Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-            DatabaseModule.Command = JuniperHolder.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
+            DatabaseModule.Command = ConnectionCommandFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
             Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             Dta = DataTableFactory.Invoke()
             PasswordPolicy.Apply(Dta, Reader)
@@ -72,7 +72,7 @@ Partial Public Class frmEmployee
             Dim CountLabel As Label = Me.lblActive
             Dim CountPrefix As String = StringTable2.GetString(29531)
             RowCount = DiscountRules.Apply(CommentHolder.Apply(Dta))
-            ModuleHolder.Apply(CountLabel, InstanceHolder095.Invoke(CountPrefix, ValueFormatter.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
+            ControlTextWriter.Invoke(CountLabel, InstanceHolder095.Invoke(CountPrefix, ValueFormatter.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             ResourceDisposer.Invoke(Dta)
             GridView1 = Me.EmployeeView
             ProtectedSelfHolder090.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41720)), StringTable2.GetString(11660))
@@ -87,7 +87,7 @@ Partial Public Class frmEmployee
             GridView1 = SharedGridViewHolder.Grid
         Catch ex As Exception
             If Reader IsNot Nothing AndAlso Not Reader.IsClosed Then ReaderCloser.Invoke(Reader)
-            Dim AnswerData As System.Windows.Forms.DialogResult = CashDrawerLog.Invoke(ConsignmentHolder.Apply(ex))
+            Dim AnswerData As System.Windows.Forms.DialogResult = CashDrawerLog.Invoke(ExceptionMessageReader.Invoke(ex))
         End Try
         TextResetter.Invoke(Me.ucCl1)
     End Sub

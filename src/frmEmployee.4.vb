@@ -12,10 +12,10 @@ Partial Class frmEmployee
         ' Every flag here is stored as an Int32, and any nonzero value means True. The offsets
         ' step by four, one 4-byte value each, so adding or removing a setting shifts every later
         ' offset.
-        DeliveryRoutes.Invoke(DepartmentHolder.Invoke(target), ResourceReader.ReadInt32(41860) <> 0)
+        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(target), ResourceReader.ReadInt32(41860) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(target), ResourceReader.ReadInt32(41864) <> 0)
-        SupplierHolder.Invoke(AppointmentHolder.Invoke(target), ResourceReader.ReadInt32(41868) <> 0)
-        TableOrders.Invoke(AppointmentHolder.Invoke(target), ResourceReader.ReadInt32(41872) <> 0)
+        FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(target), ResourceReader.ReadInt32(41868) <> 0)
+        TableOrders.Invoke(MenuOptionsReader.Invoke(target), ResourceReader.ReadInt32(41872) <> 0)
         target = SharedGridViewHolder.Grid
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Me.gvEmployee
         ' The stored integer is cast to FontStyle flags, so it can combine several styles.
@@ -27,18 +27,18 @@ Partial Class frmEmployee
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41908)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41912)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41916)))
-        WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41920) <> 0)
+        RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41920) <> 0)
         ' CType does not check the integer against WordWrap, so an undefined number is set without
         ' any error.
-        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), CType(ResourceReader.ReadInt32(41924), DevExpress.Utils.WordWrap))
+        WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), CType(ResourceReader.ReadInt32(41924), DevExpress.Utils.WordWrap))
         ' DefaultBoolean also allows Default, not just True or False.
-        PagerHolder.Invoke(DepartmentHolder.Invoke(view), CType(ResourceReader.ReadInt32(41928), DevExpress.Utils.DefaultBoolean))
-        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(view), CType(ResourceReader.ReadInt32(41932), DevExpress.Utils.DefaultBoolean))
-        TernHolder.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(41936) <> 0)
+        VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(view), CType(ResourceReader.ReadInt32(41928), DevExpress.Utils.DefaultBoolean))
+        HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(view), CType(ResourceReader.ReadInt32(41932), DevExpress.Utils.DefaultBoolean))
+        RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(41936) <> 0)
         FocusRectStyleSetter.Invoke(view, CType(ResourceReader.ReadInt32(41940), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
         UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(41944) <> 0)
-        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(view), ResourceReader.ReadInt32(41948) <> 0)
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41952) <> 0)
+        FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(view), ResourceReader.ReadInt32(41948) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41952) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(view), CType(ResourceReader.ReadInt32(41956), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
         view = SharedGridViewHolder.Grid
     End Sub

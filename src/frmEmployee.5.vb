@@ -83,10 +83,10 @@ Partial Public Class frmEmployee
         Dim mainView As GridView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(Me.gcEmployee))
         DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42024)))
         Dim view As GridView = mainView
-        DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(42028) <> 0)
+        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(42028) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(42032) <> 0)
-        SupplierHolder.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(42036) <> 0)
-        TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(42040) <> 0)
+        FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(42036) <> 0)
+        TableOrders.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(42040) <> 0)
         view = SharedGridViewHolder.Grid
 
         Dim gridView As GridView = Me.gvEmployee
@@ -103,17 +103,17 @@ Partial Public Class frmEmployee
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42076)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42080)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42084)))
-        WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42088) <> 0)
-        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), CType(ResourceReader.ReadInt32(42092), WordWrap))
+        RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42088) <> 0)
+        WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), CType(ResourceReader.ReadInt32(42092), WordWrap))
         ' DefaultBoolean.Default leaves the choice to the inherited setting instead of forcing
         ' True or False.
-        PagerHolder.Invoke(DepartmentHolder.Invoke(gridView), CType(ResourceReader.ReadInt32(42096), DefaultBoolean))
-        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(gridView), CType(ResourceReader.ReadInt32(42100), DefaultBoolean))
-        TernHolder.Invoke(DepartmentHolder.Invoke(gridView), ResourceReader.ReadInt32(42104) <> 0)
+        VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(gridView), CType(ResourceReader.ReadInt32(42096), DefaultBoolean))
+        HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(gridView), CType(ResourceReader.ReadInt32(42100), DefaultBoolean))
+        RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(gridView), ResourceReader.ReadInt32(42104) <> 0)
         FocusRectStyleSetter.Invoke(gridView, CType(ResourceReader.ReadInt32(42108), DrawFocusRectStyle))
         UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), ResourceReader.ReadInt32(42112) <> 0)
-        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(gridView), ResourceReader.ReadInt32(42116) <> 0)
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42120) <> 0)
+        FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(gridView), ResourceReader.ReadInt32(42116) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42120) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gridView), CType(ResourceReader.ReadInt32(42124), GroupFooterShowMode))
         gridView = SharedGridViewHolder.Grid
     End Sub

@@ -46,9 +46,9 @@ Partial Public Class frmEmployee
             lstrInstructions(ResourceReader.ReadInt32(42328)) = StringTable2.GetString(22676)
             lstrInstructions(ResourceReader.ReadInt32(42332)) = CStr(Holder045.Invoke(txtSalary)).Replace("'", "''")
             lstrInstructions(ResourceReader.ReadInt32(42336)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42340)) = DateFormatter.Invoke(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
+            lstrInstructions(ResourceReader.ReadInt32(42340)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             lstrInstructions(ResourceReader.ReadInt32(42344)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42348)) = DateFormatter.Invoke(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
+            lstrInstructions(ResourceReader.ReadInt32(42348)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             lstrInstructions(ResourceReader.ReadInt32(42352)) = StringTable2.GetString(22676)
             lstrInstructions(ResourceReader.ReadInt32(42356)) = SelfHolder007.InvokeStatic(RecordStore.Flags.Active)
             lstrInstructions(ResourceReader.ReadInt32(42360)) = StringTable2.GetString(22676)
@@ -73,7 +73,7 @@ Partial Public Class frmEmployee
             lstrInstructions(ResourceReader.ReadInt32(42424)) = StringTable2.GetString(79638)
             lstrInstructions(ResourceReader.ReadInt32(42428)) = CStr(Holder045.Invoke(txtSalary)).Replace("'", "''")
             lstrInstructions(ResourceReader.ReadInt32(42432)) = StringTable2.GetString(61327)
-            lstrInstructions(ResourceReader.ReadInt32(42436)) = DateFormatter.Invoke(WalnutHolder.InvokeStatic(), StringTable2.GetString(22572))
+            lstrInstructions(ResourceReader.ReadInt32(42436)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             lstrInstructions(ResourceReader.ReadInt32(42440)) = StringTable2.GetString(61368)
             lstrInstructions(ResourceReader.ReadInt32(42444)) = SelfHolder007.InvokeStatic(RecordStore.Flags.Active)
             lstrInstructions(ResourceReader.ReadInt32(42448)) = StringTable2.GetString(79665)
@@ -82,8 +82,8 @@ Partial Public Class frmEmployee
             DatabaseModule.SqlText = SharedHolder031.InvokeStatic(lstrInstructions)
         End If
 
-        If ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText) Then
-            Dim lResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Message)
+        If SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText) Then
+            Dim lResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Message)
         End If
 
         AppearanceHelper.Invoke(cboDepartment, ResourceReader.ReadInt32(42460))
@@ -99,15 +99,15 @@ Partial Public Class frmEmployee
     Private Sub ConfigureGridSummary(sender As Object, e As EventArgs) Handles btnResetSearch.Click
         ConfigureGridColumns()
         GridBinder.Invoke(grdEmployees, LoadEmployeeTable(ResourceReader.ReadInt32(42484) <> 0, ResourceReader.ReadInt32(42488)))
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(gvEmployees), ResourceReader.ReadInt32(42492) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(gvEmployees), ResourceReader.ReadInt32(42492) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42496), GroupFooterShowMode))
 
         Dim lcolAmount As GridColumn = GridColumnFactory.Invoke()
         lcolAmount = CypressHolder.Invoke(UnitHolder.Invoke(gvEmployees), StringTable2.GetString(77712))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), CType(ResourceReader.ReadInt32(42500), SummaryItemType))
-        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), StringTable2.GetString(31559))
+        SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), StringTable2.GetString(31559))
 
-        Dim lobjGroupSummary As GridGroupSummaryItem = WatermarkHolder.Invoke(QuantityRounder.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
+        Dim lobjGroupSummary As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
     End Sub
 
 #End Region

@@ -46,7 +46,7 @@ Partial Public Class frmEmployee
             yearPart = ""
             flag = Support.ObjectToBooleanConverter.Invoke(Support.RowItemReader.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42588)), Support.ResourceReader.ReadInt32(42592)))
             If flag Then
-                yearValue = Support.TextToIntegerConverter.Invoke(Support.Formatter.Run(Support.SlotHolder026.Run(Support.WalnutHolder.Run(), Support.StringTable2.GetString(19164)), Support.ResourceReader.ReadInt32(42596)))
+                yearValue = Support.TextToIntegerConverter.Invoke(Support.Formatter.Run(Support.SlotHolder026.Run(Support.CurrentDateTimeReader.Invoke(), Support.StringTable2.GetString(19164)), Support.ResourceReader.ReadInt32(42596)))
                 ' Years below the stored threshold get a fixed offset added before being formatted
                 ' to the stored width.
                 flag = yearValue < Support.ResourceReader.ReadInt32(42600)

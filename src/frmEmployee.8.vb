@@ -40,14 +40,14 @@ Partial Public Class frmEmployee
         ' The key data is converted with CInt before the comparison. Only a matching key changes
         ' e.
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42952) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(42956) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(42956) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnCodeKeyDown(sender As Object, e As KeyEventArgs) Handles txtEmployeeNumber.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42960) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(42964) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(42964) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -57,7 +57,7 @@ Partial Public Class frmEmployee
 
     Private Sub OnNameKeyDown(sender As Object, e As KeyEventArgs) Handles txtEmployeeLastName.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42968) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(42972) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(42972) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -69,7 +69,7 @@ Partial Public Class frmEmployee
         ' When the grid-view check matches the read value, nothing happens and the window stays
         ' open. Otherwise a value from the focused row is stored before closing, so code that
         ' reads DatabaseModule.UserName after the window shuts sees the chosen employee.
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
         Else
             DatabaseModule.UserName = SharedHolder062.Execute(GridViewCellValueReader.Invoke(gvEmployee, SelectedRowHandlesReader.Invoke(gvEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
             FormCloser.Invoke(Me)
@@ -80,7 +80,7 @@ Partial Public Class frmEmployee
         ' This call runs before the initialization check, so it runs even when the grid is not
         ' loaded.
         ReportContext.ActiveDocument.Instance = My.Forms.frmCalendarEmployee
-        Dim mResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
+        Dim mResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         If If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(42984) Then
         Else
             ' Binding comes first, then columns, refresh and group settings. The summaries below
@@ -97,16 +97,16 @@ Partial Public Class frmEmployee
             Dim mGrpSummaryComm As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(mGrpSummaryComm, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(mGrpSummaryComm, CType(ResourceReader.ReadInt32(42996), DevExpress.Data.SummaryItemType))
-            Dim mCount0 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummaryComm)
+            Dim mCount0 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummaryComm)
 
             Dim mGrpSummary As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(mGrpSummary, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(mGrpSummary, CType(ResourceReader.ReadInt32(43000), DevExpress.Data.SummaryItemType))
-            ScheduleHolder.Invoke(mGrpSummary, StringTable2.GetString(31930))
+            SummaryDisplayFormatSetter.Invoke(mGrpSummary, StringTable2.GetString(31930))
             ' The column is looked up by the same string-table entry that names the summary's
             ' field.
-            QuarryHolder.Invoke(mGrpSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvEmployee), StringTable2.GetString(27584)))
-            Dim mCount As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummary)
+            GroupFooterColumnSetter.Invoke(mGrpSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvEmployee), StringTable2.GetString(27584)))
+            Dim mCount As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummary)
         End If
     End Sub
 

@@ -13,7 +13,7 @@ Partial Public Class frmInvBillDetail
         Dim l_intRow As Integer
         Dim l_objValues As Object()
         '------------------------------------------
-        If TundraHolder.Invoke(_database, DatabaseModule.SqlText) > ResourceReader.ReadInt32(49700) Then
+        If QueryRecordCounter.Invoke(_database, DatabaseModule.SqlText) > ResourceReader.ReadInt32(49700) Then
             l_intReturn = CByte(DefaultButtonMessageBoxShower.Invoke(InstanceHolder095.Execute(StringTable2.GetString(91695), p_strBillNumber, StringTable2.GetString(91724)), StringTable2.GetString(91926), CType(ResourceReader.ReadInt32(49704), MessageBoxButtons), CType(ResourceReader.ReadInt32(49708), MessageBoxIcon), CType(ResourceReader.ReadInt32(49712), MessageBoxDefaultButton)))
             If l_intReturn = ResourceReader.ReadInt32(49716) Then
                 SaveBillDetail = ResourceReader.ReadInt32(49720) <> 0
@@ -22,18 +22,18 @@ Partial Public Class frmInvBillDetail
         End If
         '-------------------
         DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(91967), p_strBillNumber, StringTable2.GetString(91652))
-        If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(49724) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-        l_cmdCommand = PlanHolder.Execute()
+        If CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(49724) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
+        l_cmdCommand = OleDbCommandFactory.Invoke()
         CommandConnectionSetter.Invoke(l_cmdCommand, DatabaseModule.Connection)
-        StatusBarHolder.Invoke(l_cmdCommand, DatabaseModule.SqlText)
+        CommandTextSetter.Invoke(l_cmdCommand, DatabaseModule.SqlText)
         DatabaseModule.Reader = CommandReaderExecutor.Invoke(l_cmdCommand)
         Try
-        l_lngRowIndex = KestrelHolder.Invoke(dgvBillDetail)
+        l_lngRowIndex = RowCountReader.GetLimit(dgvBillDetail)
         DataReaderAdvancer.Invoke(DatabaseModule.Reader)
-        If RavenHolder.Invoke(DatabaseModule.Reader) Then
+        If ReaderHasRowsChecker.Invoke(DatabaseModule.Reader) Then
             l_blnFound = ResourceReader.ReadInt32(49728) <> 0
-            For l_intRow = ResourceReader.ReadInt32(49732) To KestrelHolder.Invoke(dgvBillDetail) - ResourceReader.ReadInt32(49736) Step ResourceReader.ReadInt32(49756)
-                If OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), l_intRow)), ResourceReader.ReadInt32(49740))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27322))), ResourceReader.ReadInt32(49744) <> 0) Then
+            For l_intRow = ResourceReader.ReadInt32(49732) To RowCountReader.GetLimit(dgvBillDetail) - ResourceReader.ReadInt32(49736) Step ResourceReader.ReadInt32(49756)
+                If ValuesEqualChecker.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), l_intRow)), ResourceReader.ReadInt32(49740))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27322))), ResourceReader.ReadInt32(49744) <> 0) Then
                     CalculateBillTotals()
                     l_blnFound = ResourceReader.ReadInt32(49748) <> 0
                     SaveBillDetail = ResourceReader.ReadInt32(49752) <> 0
@@ -41,7 +41,7 @@ Partial Public Class frmInvBillDetail
                 End If
             Next
             If If(l_blnFound, 1, 0) = ResourceReader.ReadInt32(49760) Then
-                If AppFlags.IsQuietMode AndAlso If(KestrelHolder.Invoke(dgvBillDetail) < ResourceReader.ReadInt32(49764), 1, 0) = ResourceReader.ReadInt32(49768) Then
+                If AppFlags.IsQuietMode AndAlso If(RowCountReader.GetLimit(dgvBillDetail) < ResourceReader.ReadInt32(49764), 1, 0) = ResourceReader.ReadInt32(49768) Then
                     MessageBoxPrompter.Invoke(StringTable2.GetString(92373), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(49772), MessageBoxButtons), CType(ResourceReader.ReadInt32(49776), MessageBoxIcon))
                     TextResetter.Invoke(txtItemCode)
                     Holder043.Invoke(txtItemCode)
@@ -60,7 +60,7 @@ Partial Public Class frmInvBillDetail
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49812)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49816)), StringTable2.GetString(10638))
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49820)), SlotHolder026.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(27584)))), StringTable2.GetString(10638)))
-                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49824)), LedgerHolder.Execute(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85332))))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvBillDetail), CInt(l_lngRowIndex))), ResourceReader.ReadInt32(49824)), BoxedValueCopier.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(85332))))
                 CalculateBillTotals()
                 SaveBillDetail = ResourceReader.ReadInt32(49828) <> 0
             End If

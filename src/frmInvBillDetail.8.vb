@@ -19,14 +19,14 @@ Partial Public Class frmInvBillDetail
         Dim dtr As OleDbDataReader = Nothing
 
         Try
-            DatabaseModule.Command = PlanHolder.Run()
+            DatabaseModule.Command = OleDbCommandFactory.Invoke()
             ' The connection call only runs when the first call returns the stored value.
             ' Otherwise the connection is used as it is.
-            If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = Support.ConstantTable.ReadInt32(49228) Then
+            If CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = Support.ConstantTable.ReadInt32(49228) Then
                 ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
             CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
-            StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
+            CommandTextSetter.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
             dtr = CommandReaderExecutor.Invoke(DatabaseModule.Command)
 
             ' Each row overwrites txtNum, so with several rows the last one read is what remains.
@@ -35,7 +35,7 @@ Partial Public Class frmInvBillDetail
                 ValueAssigner.Invoke(txtNum, CObj(TextToIntegerConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660))))))
             End While
         Catch exSql As Exception
-            Dim result As DialogResult = CashDrawerLog.Run(ConsignmentHolder.Invoke(exSql))
+            Dim result As DialogResult = CashDrawerLog.Run(ExceptionMessageReader.Invoke(exSql))
         Finally
             If dtr IsNot Nothing Then
                 ReaderCloser.Invoke(dtr)
@@ -53,10 +53,10 @@ Partial Public Class frmInvBillDetail
     Private Sub HandleStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckFodecComput.CheckedChanged
         If BoolConverter.Invoke(ckFodecComput) Then
             RefreshBillTotals()
-            DepositHolder.Invoke(txtFodec, Support.ConstantTable.ReadInt32(49232) <> 0)
+            EnabledFlagSetter.Invoke(txtFodec, Support.ConstantTable.ReadInt32(49232) <> 0)
         Else
             SlotHolder075.Invoke(txtFodec, "")
-            DepositHolder.Invoke(txtFodec, Support.ConstantTable.ReadInt32(49236) <> 0)
+            EnabledFlagSetter.Invoke(txtFodec, Support.ConstantTable.ReadInt32(49236) <> 0)
         End If
         Dim bEnableControle As Boolean = Holder043.Invoke(txtFodec)
     End Sub
@@ -87,7 +87,7 @@ Partial Public Class frmInvBillDetail
         End If
         yearPart = ""
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49256)), Support.ConstantTable.ReadInt32(49260))) Then
-            yearValue = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49264)))
+            yearValue = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49264)))
             If yearValue < Support.ConstantTable.ReadInt32(49268) Then
                 yearValue = yearValue + Support.ConstantTable.ReadInt32(49272)
             End If
@@ -99,11 +99,11 @@ Partial Public Class frmInvBillDetail
         ' When dates are used, the query is filtered on both the formatted date and the year. The
         ' result is made from prefix, optional part, year, date and counter, in that order.
         If useDate Then
-            yearValue2 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49296)))
+            yearValue2 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49296)))
             If yearValue2 < Support.ConstantTable.ReadInt32(49300) Then
                 yearValue2 = yearValue2 + Support.ConstantTable.ReadInt32(49304)
             End If
-            datePart = QrCodeHolder.Run(StringDateHelpers.FormatDateLong(WalnutHolder.Run()), Support.ConstantTable.ReadInt32(49308))
+            datePart = QrCodeHolder.Run(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), Support.ConstantTable.ReadInt32(49308))
             datePart = Formatter.Run(DayHolder.Run(StringTable2.GetString(19181), datePart), Support.ConstantTable.ReadInt32(49312))
             parts = StringArrayFactory.CreateStringArray(Support.ConstantTable.ReadInt32(49316))
             parts(Support.ConstantTable.ReadInt32(49320)) = StringTable2.GetString(90395)
@@ -129,10 +129,10 @@ Partial Public Class frmInvBillDetail
                 DatabaseModule.SqlText = InstanceHolder095.Run(StringTable2.GetString(90725), yearPart, StringTable2.GetString(19731))
                 SlotHolder075.Invoke(txtFodec, SharedHolder138.Run(firstPart, secondPart, yearPart, Formatter.Run(DayHolder.Run(StringTable2.GetString(19502), SlotHolder009.Run(NextAutoIdReader.Invoke(_database, DatabaseModule.SqlText))), lengthValue)))
             Else
-                datePart2 = QrCodeHolder.Run(StringDateHelpers.FormatDateLong(WalnutHolder.Run()), Support.ConstantTable.ReadInt32(49384))
+                datePart2 = QrCodeHolder.Run(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), Support.ConstantTable.ReadInt32(49384))
                 datePart2 = Formatter.Run(DayHolder.Run(StringTable2.GetString(19181), datePart2), Support.ConstantTable.ReadInt32(49388))
                 emptyDatePart = StringTable2.GetString(19181)
-                yearValue3 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(WalnutHolder.Run()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49392)))
+                yearValue3 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49392)))
                 If yearValue3 < Support.ConstantTable.ReadInt32(49396) Then
                     yearValue3 = yearValue3 + Support.ConstantTable.ReadInt32(49400)
                 End If

@@ -28,7 +28,7 @@ Partial Public Class frmInvBillDetail
         cLine2 = ""
         lTest = ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49472)), ResourceReader.ReadInt32(49476)))
         If lTest Then
-            nYear = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(49480)))
+            nYear = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(49480)))
             ' A value below the threshold is shifted by a fixed amount before formatting. The day
             ' value in the other branch follows the same rule.
             lTest = nYear < ResourceReader.ReadInt32(49484)
@@ -41,12 +41,12 @@ Partial Public Class frmInvBillDetail
         lZatca = TextToBooleanConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dtfirst), ResourceReader.ReadInt32(49504)), ResourceReader.ReadInt32(49508))))
         lTest = lZatca
         If lTest Then
-            nDay = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(49512)))
+            nDay = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(49512)))
             lTest = nDay < ResourceReader.ReadInt32(49516)
             If lTest Then nDay = nDay + ResourceReader.ReadInt32(49520)
             ' The same cDate goes into both the query and the displayed text, so the two always
             ' carry the same date.
-            [cDate] = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ResourceReader.ReadInt32(49524))
+            [cDate] = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), ResourceReader.ReadInt32(49524))
             [cDate] = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), [cDate]), ResourceReader.ReadInt32(49528))
             aParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(49532))
             aParts(ResourceReader.ReadInt32(49536)) = StringTable2.GetString(90395)
@@ -90,7 +90,7 @@ Partial Public Class frmInvBillDetail
                 ' not a code came back.
                 AppFlags.Flag = ResourceReader.ReadInt32(49588) <> 0
                 ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
-                Dim nResult As DialogResult = MeterHolder.Execute(ReportContext.ActiveDocument.Instance)
+                Dim nResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
                 ' Or, not OrElse, so both checks on DatabaseModule.UserName always run. The picked
                 ' code is saved only when the combined result is true.
                 lOpen = EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(49592) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(49596) <> 0) = ResourceReader.ReadInt32(49600), 1, 0) = ResourceReader.ReadInt32(49604)
@@ -129,7 +129,7 @@ Partial Public Class frmInvBillDetail
                     DatabaseModule.DataSource = StringTable2.GetString(35925)
                     AppFlags.Flag = ResourceReader.ReadInt32(49672) <> 0
                     ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
-                    Dim nResult As DialogResult = MeterHolder.Execute(ReportContext.ActiveDocument.Instance)
+                    Dim nResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
                     lTest = EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(49676) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(49680) <> 0) = ResourceReader.ReadInt32(49684), 1, 0) = ResourceReader.ReadInt32(49688)
                     If lTest Then
                         Dim lTemp As Boolean = SaveBillDetail(DatabaseModule.UserName)

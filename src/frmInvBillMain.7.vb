@@ -9,7 +9,7 @@ Partial Public Class frmInvBillMain
     Private Sub ConfigureGroupSummaries(sender As Object, e As EventArgs) Handles btnItemGroupDateInvoice.Click
 
         ReportContext.ActiveDocument.Instance = My.Forms.frmCalendar
-        Dim msg As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
+        Dim msg As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         Dim item As GridGroupSummaryItem
         Dim item1 As GridGroupSummaryItem
         Dim item2 As GridGroupSummaryItem
@@ -43,29 +43,29 @@ Partial Public Class frmInvBillMain
             item = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(item, StringTable2.GetString(87861))
             SummaryTypeSetter.Invoke(item, CType(ResourceReader.ReadInt32(53244), SummaryItemType))
-            ScheduleHolder.Invoke(item, StringTable2.GetString(31885))
-            ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item)
+            SummaryDisplayFormatSetter.Invoke(item, StringTable2.GetString(31885))
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewDetl), item)
 
             item1 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(item1, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(item1, CType(ResourceReader.ReadInt32(53248), SummaryItemType))
-            ScheduleHolder.Invoke(item1, StringTable2.GetString(31930))
-            QuarryHolder.Invoke(item1, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(27584)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item1)
+            SummaryDisplayFormatSetter.Invoke(item1, StringTable2.GetString(31930))
+            GroupFooterColumnSetter.Invoke(item1, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(27584)))
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewDetl), item1)
 
             item2 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(item2, StringTable2.GetString(85260))
             SummaryTypeSetter.Invoke(item2, CType(ResourceReader.ReadInt32(53252), SummaryItemType))
-            ScheduleHolder.Invoke(item2, StringTable2.GetString(99182))
-            QuarryHolder.Invoke(item2, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85260)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item2)
+            SummaryDisplayFormatSetter.Invoke(item2, StringTable2.GetString(99182))
+            GroupFooterColumnSetter.Invoke(item2, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85260)))
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewDetl), item2)
 
             item3 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(item3, StringTable2.GetString(85296))
             SummaryTypeSetter.Invoke(item3, CType(ResourceReader.ReadInt32(53256), SummaryItemType))
-            ScheduleHolder.Invoke(item3, StringTable2.GetString(99217))
-            QuarryHolder.Invoke(item3, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85296)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(grdViewDetl), item3)
+            SummaryDisplayFormatSetter.Invoke(item3, StringTable2.GetString(99217))
+            GroupFooterColumnSetter.Invoke(item3, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85296)))
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewDetl), item3)
         End If
 
     End Sub

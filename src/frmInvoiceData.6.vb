@@ -36,21 +36,21 @@ Partial Public Class frmInvoiceData
             ' These steps and InitializeGridColumns run before the query fills gcInvoices. The
             ' column settings further down run only after the query.
             CostCenters.Invoke(UnitHolder.Invoke(gvInvoices))
-            GridBinder.Invoke(gcInvoices, PayloadHolder.Payload)
+            GridBinder.Invoke(gcInvoices, NothingHolder.Payload)
             InitializeGridColumns()
             ' ConnectionOpener is called on the connection only when its state matches the compared
             ' value, and always before the query uses that connection.
-            If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(56748) Then
+            If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(56748) Then
                 ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
             ' queryResult feeds both the status choice and the text formatted into lblStatus.
-            queryResult = IngredientHolder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), gcInvoices)
+            queryResult = GridDataSetBinder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), gcInvoices)
             ' The inner If turns one comparison into 1 or 0, and that is compared with a
             ' second value, so exactly one of the two status texts is shown.
             If If(queryResult = ResourceReader.ReadInt32(56752), 1, 0) = ResourceReader.ReadInt32(56756) Then
-                ModuleHolder.Invoke(lblStatus, InstanceHolder095.Execute(StringTable2.GetString(29531), SlotHolder026.Execute(queryResult, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
+                ControlTextWriter.Invoke(lblStatus, InstanceHolder095.Execute(StringTable2.GetString(29531), SlotHolder026.Execute(queryResult, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             Else
-                ModuleHolder.Invoke(lblStatus, StringTable2.GetString(35966))
+                ControlTextWriter.Invoke(lblStatus, StringTable2.GetString(35966))
             End If
 
             view = gvInvoices
@@ -80,10 +80,10 @@ Partial Public Class frmInvoiceData
             mainView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(gcInvoices))
             DefaultAppearanceFontSetter.Create(SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56876)))
 
-            DeliveryRoutes.Invoke(DepartmentHolder.Invoke(mainView), CBool(ResourceReader.ReadInt32(56880)))
+            DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(mainView), CBool(ResourceReader.ReadInt32(56880)))
             GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(mainView), CBool(ResourceReader.ReadInt32(56884)))
-            SupplierHolder.Invoke(AppointmentHolder.Invoke(mainView), CBool(ResourceReader.ReadInt32(56888)))
-            TableOrders.Invoke(AppointmentHolder.Invoke(mainView), CBool(ResourceReader.ReadInt32(56892)))
+            FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(mainView), CBool(ResourceReader.ReadInt32(56888)))
+            TableOrders.Invoke(MenuOptionsReader.Invoke(mainView), CBool(ResourceReader.ReadInt32(56892)))
 
             ' view again refers to gvInvoices, the same view used for the column settings
             ' above.
@@ -95,22 +95,22 @@ Partial Public Class frmInvoiceData
             Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56920)))
             Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56924)))
             Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56928)))
-            WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56932)))
-            TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(56936))
-            PagerHolder.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(56940))
-            HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(56944))
-            TernHolder.Invoke(DepartmentHolder.Invoke(view), CBool(ResourceReader.ReadInt32(56948)))
+            RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56932)))
+            WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(56936))
+            VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(56940))
+            HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(56944))
+            RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(view), CBool(ResourceReader.ReadInt32(56948)))
             FocusRectStyleSetter.Invoke(view, ResourceReader.ReadInt32(56952))
             UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), CBool(ResourceReader.ReadInt32(56956)))
-            FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(view), CBool(ResourceReader.ReadInt32(56960)))
-            YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56964)))
+            FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(view), CBool(ResourceReader.ReadInt32(56960)))
+            FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56964)))
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(56968))
 
         Catch ex As System.Exception
             ' Any failure inside the Try ends here, and the grid settings after the failing
             ' line are skipped. lblStatus keeps whatever it was last set to, which may be from
             ' an earlier load.
-            DebtRegister.Execute(ExceptionMessage.Invoke(ex), ResourceReader.ReadInt32(56972), PayloadHolder.Payload)
+            DebtRegister.Execute(ExceptionMessage.Invoke(ex), ResourceReader.ReadInt32(56972), NothingHolder.Payload)
         End Try
     End Sub
 

@@ -27,22 +27,22 @@ Partial Public Class frmInvoiceDetail
         Else
             DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(123701), Replace(strItemCode, "'", "''"), StringTable2.GetString(10035))
         End If
-        If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(67780) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-        cmdSelect = PlanHolder.Execute()
+        If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(67780) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
+        cmdSelect = OleDbCommandFactory.Invoke()
         CommandConnectionSetter.Invoke(cmdSelect, DatabaseModule.Connection)
-        StatusBarHolder.Invoke(cmdSelect, DatabaseModule.SqlText)
+        CommandTextSetter.Invoke(cmdSelect, DatabaseModule.SqlText)
         DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmdSelect)
         Try
         ' Taken before any row is added. The new line is then addressed at this index, so it must
         ' stay the count from before the add.
-        lngRowCount = KestrelHolder.GetLimit(_dataGridView)
+        lngRowCount = RowCountReader.GetLimit(_dataGridView)
         DataReaderAdvancer.Invoke(DatabaseModule.Reader)
-        If RavenHolder.Invoke(DatabaseModule.Reader) Then
+        If ReaderHasRowsChecker.Invoke(DatabaseModule.Reader) Then
             blnNotFound = ResourceReader.ReadInt32(67784) <> 0
             ' Scans the existing lines for the same item. Exit For stops at the first match, so if
             ' the code appears twice only one line is changed.
-            For intRow = ResourceReader.ReadInt32(67788) To KestrelHolder.GetLimit(_dataGridView) - ResourceReader.ReadInt32(67792) Step ResourceReader.ReadInt32(67856)
-                If OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67796))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67800) <> 0) Then
+            For intRow = ResourceReader.ReadInt32(67788) To RowCountReader.GetLimit(_dataGridView) - ResourceReader.ReadInt32(67792) Step ResourceReader.ReadInt32(67856)
+                If ValuesEqualChecker.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67796))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67800) <> 0) Then
                     CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67804)), SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67808)))) + ResourceReader.ReadDouble(67812), StringTable2.GetString(10638)))
                     dblAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67820))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67824)))))
                     ' The discount is either kept from a cell as it stands or worked out from the
@@ -67,7 +67,7 @@ Partial Public Class frmInvoiceDetail
                 ' common exit itself, because it skips that tail; drop one here and this path
                 ' leaves them undone.
                 If AppFlags.IsQuietMode Then
-                    If If(KestrelHolder.GetLimit(_dataGridView) < ResourceReader.ReadInt32(67864), 1, 0) = ResourceReader.ReadInt32(67868) Then
+                    If If(RowCountReader.GetLimit(_dataGridView) < ResourceReader.ReadInt32(67864), 1, 0) = ResourceReader.ReadInt32(67868) Then
                         MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(67872), ResourceReader.ReadInt32(67876))
                         ReaderCloser.Invoke(DatabaseModule.Reader)
                         ObjectDisposer.Invoke(cmdSelect)

@@ -9,23 +9,23 @@ Partial Public Class frmInvoiceDetail
 
         DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(123701), Replace(itemCode, "'", "''"), StringTable2.GetString(10035))
 
-        If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(67960) Then
+        If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(67960) Then
             ConnectionOpener.Invoke(DatabaseModule.Connection)
         End If
 
-        Dim command As OleDbCommand = PlanHolder.Execute()
+        Dim command As OleDbCommand = OleDbCommandFactory.Invoke()
         CommandConnectionSetter.Invoke(command, DatabaseModule.Connection)
-        StatusBarHolder.Invoke(command, DatabaseModule.SqlText)
+        CommandTextSetter.Invoke(command, DatabaseModule.SqlText)
         DatabaseModule.Reader = CommandReaderExecutor.Invoke(command)
         Try
-        Dim rowCount As Long = KestrelHolder.GetLimit(Me._dataGridView)
+        Dim rowCount As Long = RowCountReader.GetLimit(Me._dataGridView)
         DataReaderAdvancer.Invoke(DatabaseModule.Reader)
 
-        If RavenHolder.Invoke(DatabaseModule.Reader) Then
+        If ReaderHasRowsChecker.Invoke(DatabaseModule.Reader) Then
             Dim itemFound As Boolean = (ResourceReader.ReadInt32(67964) <> 0)
-            For rowIndex As Integer = ResourceReader.ReadInt32(67968) To KestrelHolder.GetLimit(Me._dataGridView) - ResourceReader.ReadInt32(67972) Step ResourceReader.ReadInt32(68036)
+            For rowIndex As Integer = ResourceReader.ReadInt32(67968) To RowCountReader.GetLimit(Me._dataGridView) - ResourceReader.ReadInt32(67972) Step ResourceReader.ReadInt32(68036)
 
-                If OpalHolder.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67976))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67980) <> 0) Then
+                If ValuesEqualChecker.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67976))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67980) <> 0) Then
                     CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67984)), SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67988)))) + ResourceReader.ReadDouble(67992), StringTable2.GetString(10638)))
                     Dim amount As Double = ObjectToDoubleConverter.Invoke(StockTransfers.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68000))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68004)))))
                     If CheckedStateReader.Invoke(Me.FCP) Then
@@ -43,7 +43,7 @@ Partial Public Class frmInvoiceDetail
 
             If If(itemFound, 1, 0) = ResourceReader.ReadInt32(68040) Then
 
-                If AppFlags.IsQuietMode AndAlso If(KestrelHolder.GetLimit(Me._dataGridView) < ResourceReader.ReadInt32(68044), 1, 0) = ResourceReader.ReadInt32(68048) Then
+                If AppFlags.IsQuietMode AndAlso If(RowCountReader.GetLimit(Me._dataGridView) < ResourceReader.ReadInt32(68044), 1, 0) = ResourceReader.ReadInt32(68048) Then
                     MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(68052), MessageBoxButtons), CType(ResourceReader.ReadInt32(68056), MessageBoxIcon))
                     ReaderCloser.Invoke(DatabaseModule.Reader)
                     ObjectDisposer.Invoke(command)

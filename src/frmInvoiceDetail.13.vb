@@ -7,7 +7,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub InvoiceDetailFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ObjectDisposer.Invoke(Me)
-        XericHolder.Invoke(Me)
+        FormRedrawer.Invoke(Me)
     End Sub
     Private Sub InvoiceDetailKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Any open frmProduct instance counts, whatever opened it.
@@ -26,7 +26,7 @@ Partial Public Class frmInvoiceDetail
                 DatabaseModule.UserName = ""
                 AppFlags.LookupMode = ResourceReader.ReadInt32(68352) <> 0
                 AppFlags.SelectMode = ResourceReader.ReadInt32(68356) <> 0
-                MeterHolder.Execute(ReportContext.ActiveDocument.frmProduct)
+                ModalDialogShower.Invoke(ReportContext.ActiveDocument.frmProduct)
                 If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(68360) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(68364) <> 0) = ResourceReader.ReadInt32(68368), 1, 0) = ResourceReader.ReadInt32(68372) Then
                     SaveInvoiceDetail(DatabaseModule.UserName)
                 End If
@@ -63,7 +63,7 @@ Partial Public Class frmInvoiceDetail
                     DatabaseModule.UserName = ""
                     AppFlags.LookupMode = ResourceReader.ReadInt32(68440) <> 0
                     AppFlags.SelectMode = ResourceReader.ReadInt32(68444) <> 0
-                    MeterHolder.Execute(ReportContext.ActiveDocument.frmProduct)
+                    ModalDialogShower.Invoke(ReportContext.ActiveDocument.frmProduct)
                     If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(68448) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(68452) <> 0) = ResourceReader.ReadInt32(68456), 1, 0) = ResourceReader.ReadInt32(68460) Then
                         SaveInvoiceDetail(DatabaseModule.UserName)
                     End If
@@ -83,9 +83,9 @@ Partial Public Class frmInvoiceDetail
         DatabaseModule.UserName = ""
         AppFlags.LookupMode = ResourceReader.ReadInt32(68320) <> 0
         AppFlags.SelectMode = ResourceReader.ReadInt32(68324) <> 0
-        ' Each lookup works with a fresh picker instance from FalconHolder.
-        Dim productForm As frmProduct = FalconHolder.Invoke()
-        MeterHolder.Execute(productForm)
+        ' Each lookup works with a fresh picker instance from ProductFormFactory.
+        Dim productForm As frmProduct = ProductFormFactory.Invoke()
+        ModalDialogShower.Invoke(productForm)
         If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(68328) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(68332) <> 0) = ResourceReader.ReadInt32(68336), 1, 0) = ResourceReader.ReadInt32(68340) Then
             SaveInvoiceDetail(DatabaseModule.UserName)
         End If

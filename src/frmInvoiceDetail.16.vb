@@ -17,13 +17,13 @@ Partial Public Class frmInvoiceDetail
         Dim line1, line2, line4, line3 As String
 
         Try
-            Support.DatabaseModule.Command = Support.PlanHolder.Execute()
+            Support.DatabaseModule.Command = Support.OleDbCommandFactory.Invoke()
             Dim parts As String()
-            If Support.YewHolder.Invoke(Support.DatabaseModule.Connection) = Support.ResourceReader.ReadInt32(68856) Then
+            If Support.ConnectionStateReader.Invoke(Support.DatabaseModule.Connection) = Support.ResourceReader.ReadInt32(68856) Then
                 Support.ConnectionOpener.Invoke(Support.DatabaseModule.Connection)
             End If
             Support.CommandConnectionSetter.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.Connection)
-            Support.StatusBarHolder.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.SqlText)
+            Support.CommandTextSetter.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.SqlText)
             reader = Support.CommandReaderExecutor.Invoke(Support.DatabaseModule.Command)
             Do While Support.DataReaderAdvancer.Invoke(reader)
                 Support.SlotHolder075.Invoke(_invoiceIdTextBox, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14163))))
@@ -57,9 +57,9 @@ Partial Public Class frmInvoiceDetail
                 line3 = Support.SelfHolder042.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53512))))
                 line4 = Support.SelfHolder042.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53573))))
 
-                If If(Support.RowanHolder.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))) = Support.ResourceReader.ReadDouble(68936), 1, 0) = Support.ResourceReader.ReadInt32(68944) Then
+                If If(Support.LeadingNumberParser.Invoke(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))) = Support.ResourceReader.ReadDouble(68936), 1, 0) = Support.ResourceReader.ReadInt32(68944) Then
                     If If(Support.TextToBooleanConverter.Invoke(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(53558)))), 1, 0) = Support.ResourceReader.ReadInt32(68948) Then
-                        If If(Support.RowanHolder.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(87840)))) = Support.ResourceReader.ReadDouble(68952), 1, 0) = Support.ResourceReader.ReadInt32(68960) Then
+                        If If(Support.LeadingNumberParser.Invoke(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(87840)))) = Support.ResourceReader.ReadDouble(68952), 1, 0) = Support.ResourceReader.ReadInt32(68960) Then
                             If If(Support.SlotHolder106.Execute(line2, "", Support.ResourceReader.ReadInt32(68964) <> 0) = Support.ResourceReader.ReadInt32(68968), 1, 0) = Support.ResourceReader.ReadInt32(68972) And If(Support.SlotHolder106.Execute(line3, "", Support.ResourceReader.ReadInt32(68976) <> 0) = Support.ResourceReader.ReadInt32(68980), 1, 0) = Support.ResourceReader.ReadInt32(68984) Then
                                 parts = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(68988))
                                 parts(Support.ResourceReader.ReadInt32(68992)) = line1
@@ -154,7 +154,7 @@ Partial Public Class frmInvoiceDetail
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 reader.Close()
             End If
-            Support.CashDrawerLog.Execute(Support.ConsignmentHolder.Invoke(ex))
+            Support.CashDrawerLog.Execute(Support.ExceptionMessageReader.Invoke(ex))
         End Try
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public Class frmInvoiceDetail
         Condition = ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dsItem), ResourceReader.ReadInt32(69508)), ResourceReader.ReadInt32(69512)))
         If Condition Then
             ' A value below the threshold gets an offset added before it is formatted.
-            Abate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69516)))
+            Abate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69516)))
             Condition = Abate < ResourceReader.ReadInt32(69520)
             If Condition Then Abate = Abate + ResourceReader.ReadInt32(69524)
             Reason = Formatter.Invoke(SelfHolder007.Invoke(Abate), ResourceReader.ReadInt32(69528))
@@ -63,13 +63,13 @@ Partial Public Class frmInvoiceDetail
 
         If Condition Then
 
-            vatRate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69560)))
+            vatRate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69560)))
             Condition = vatRate < ResourceReader.ReadInt32(69564)
             If Condition Then vatRate = vatRate + ResourceReader.ReadInt32(69568)
 
             ' The same date text goes into both the query and the displayed line, so both always
             ' carry the same value.
-            DisplayText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ResourceReader.ReadInt32(69572))
+            DisplayText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), ResourceReader.ReadInt32(69572))
             DisplayText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), DisplayText), ResourceReader.ReadInt32(69576))
 
             dr = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(69580))
@@ -97,13 +97,13 @@ Partial Public Class frmInvoiceDetail
                 DatabaseModule.SqlText = InstanceHolder095.Invoke(StringTable2.GetString(125915), Reason, StringTable2.GetString(19731))
                 SlotHolder075.Execute(Me.txtAmount, SharedHolder138.Invoke(Rate, Abatement, Reason, Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19502), SlotHolder009.Invoke(NextAutoIdReader.Invoke(_dataBase, DatabaseModule.SqlText))), VATTaxRate)))
             Else
-                DeliveryText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ResourceReader.ReadInt32(69648))
+                DeliveryText = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), ResourceReader.ReadInt32(69648))
                 DeliveryText = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), DeliveryText), ResourceReader.ReadInt32(69652))
                 DefaultText = StringTable2.GetString(19181)
 
                 ' Reason is rebuilt here from the date, the same way as above, overwriting any
                 ' value set there, so the query below never uses the earlier Reason.
-                Abate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69656)))
+                Abate = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(69656)))
                 Condition = Abate < ResourceReader.ReadInt32(69660)
                 If Condition Then Abate = Abate + ResourceReader.ReadInt32(69664)
                 Reason = Formatter.Invoke(SelfHolder007.Invoke(Abate), ResourceReader.ReadInt32(69668))

@@ -32,9 +32,9 @@ Partial Public Class frmInvoiceDetail
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62520))
         AppearanceHelper.Invoke(_cmbCustomer, ResourceReader.ReadInt32(72684))
         ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72688), ResourceReader.ReadInt32(72692))
-        SalesHolder.Invoke(_cmbCustomer, holderSize)
+        ControlSizeSetter.Invoke(_cmbCustomer, holderSize)
         LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _cmbCustomer)
-        MarginSettingHolder.Invoke(toolHolder, ResourceReader.ReadInt32(72696))
+        ToolIdSetter.Invoke(toolHolder, ResourceReader.ReadInt32(72696))
         ToolbarToolInserter.Invoke(ViewerToolsReader.Invoke(ViewerToolbarGetter.Invoke(_viewerOne)), ResourceReader.ReadInt32(72700), toolHolder)
     End Sub
 
@@ -54,9 +54,9 @@ Partial Public Class frmInvoiceDetail
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62371))
         AppearanceHelper.Invoke(_modeComboBox, ResourceReader.ReadInt32(72716))
         ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72720), ResourceReader.ReadInt32(72724))
-        SalesHolder.Invoke(_modeComboBox, holderSize)
+        ControlSizeSetter.Invoke(_modeComboBox, holderSize)
         LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _modeComboBox)
-        MarginSettingHolder.Invoke(toolHolder, ResourceReader.ReadInt32(72728))
+        ToolIdSetter.Invoke(toolHolder, ResourceReader.ReadInt32(72728))
         ToolbarToolInserter.Invoke(ViewerToolsReader.Invoke(ViewerToolbarGetter.Invoke(_viewerOne)), ResourceReader.ReadInt32(72732), toolHolder)
     End Sub
 
@@ -107,7 +107,7 @@ Partial Public Class frmInvoiceDetail
         DatabaseModule.Caption = StringTable2.GetString(24949)
         ' The party list is reloaded only if the reader is still open after the confirm form.
         ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmManageDetail
-        MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
         If DatabaseModule.IsReaderOpen Then
             Dim filter As String
             ' In this branch the combo box text is cleared before the reload, and a filter built
@@ -144,7 +144,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub HandlePrimaryEscapeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _customerTaxIdTextBox.KeyDown
         If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72812) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(72816) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(72816) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -175,7 +175,7 @@ Partial Public Class frmInvoiceDetail
         Else
             ' Unlike the other key-down handlers, this one also sets a flag on keys that do not
             ' match.
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(72844) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(72844) <> 0)
         End If
     End Sub
 

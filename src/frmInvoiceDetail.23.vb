@@ -23,11 +23,11 @@ Partial Public Class frmInvoiceDetail
         If condition Then
             Holder029.Apply(_cmbCustomer, ResourceReader.ReadInt32(72880) <> 0)
             Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72884) <> 0)
-            ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72888) <> 0)
+            ToolStripItemEnabledSetter.Invoke(_reportButton, ResourceReader.ReadInt32(72888) <> 0)
         Else
             Holder029.Apply(_cmbCustomer, ResourceReader.ReadInt32(72892) <> 0)
             Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72896) <> 0)
-            ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72900) <> 0)
+            ToolStripItemEnabledSetter.Invoke(_reportButton, ResourceReader.ReadInt32(72900) <> 0)
         End If
 
         ' This pass runs after the one above. When the payment method matches any value tested
@@ -36,19 +36,19 @@ Partial Public Class frmInvoiceDetail
         condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72904) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72908)
         If condition Then
             Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72912) <> 0)
-            ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72916) <> 0)
+            ToolStripItemEnabledSetter.Invoke(_reportButton, ResourceReader.ReadInt32(72916) <> 0)
             Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72920) <> 0)
         Else
             condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72924) Or ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72928)
             If condition Then
                 Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72932) <> 0)
-                ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72936) <> 0)
+                ToolStripItemEnabledSetter.Invoke(_reportButton, ResourceReader.ReadInt32(72936) <> 0)
                 Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72940) <> 0)
             Else
                 condition = ReceiptHolder.Apply(_payMethodComboBox) = ResourceReader.ReadInt32(72944)
                 If condition Then
                     Holder029.Apply(txtRemainPayment, ResourceReader.ReadInt32(72948) <> 0)
-                    ExportHolder.Apply(_reportButton, ResourceReader.ReadInt32(72952) <> 0)
+                    ToolStripItemEnabledSetter.Invoke(_reportButton, ResourceReader.ReadInt32(72952) <> 0)
                     Holder029.Apply(_modeComboBox, ResourceReader.ReadInt32(72956) <> 0)
                 End If
             End If
@@ -96,11 +96,11 @@ Partial Public Class frmInvoiceDetail
         If CheckedStateReader.Invoke(chkShowColumns) Then
             ' Both branches look up the same two columns by name and differ only in the value they
             ' set.
-            MilestoneHolder.Apply(ColumnByNameGetter.Invoke(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(72992) <> 0)
-            MilestoneHolder.Apply(ColumnByNameGetter.Invoke(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(72996) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(72992) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(72996) <> 0)
         Else
-            MilestoneHolder.Apply(ColumnByNameGetter.Invoke(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(73000) <> 0)
-            MilestoneHolder.Apply(ColumnByNameGetter.Invoke(EquipmentHolder.Apply(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(73004) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(_dataGridView), StringTable2.GetString(18470)), ResourceReader.ReadInt32(73000) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(_dataGridView), StringTable2.GetString(17147)), ResourceReader.ReadInt32(73004) <> 0)
         End If
         ' Totals are recalculated after the column change in either branch.
         RecalculateTotals()
@@ -132,42 +132,42 @@ Partial Public Class frmInvoiceDetail
         ' The key is compared as an integer. Every key-down handler here has this shape and shows
         ' the same message string as the key-press validators.
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73024) Then
-            SwiftHolder.Apply(e, ResourceReader.ReadInt32(73028) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73028) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnSecondaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtSecondAmount.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73032) Then
-            SwiftHolder.Apply(e, ResourceReader.ReadInt32(73036) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73036) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnTertiaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtTermDays.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73040) Then
-            SwiftHolder.Apply(e, ResourceReader.ReadInt32(73044) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73044) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnQuaternaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtRoundOff.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73048) Then
-            SwiftHolder.Apply(e, ResourceReader.ReadInt32(73052) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73052) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnQuinaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtCreditLimit.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73056) Then
-            SwiftHolder.Apply(e, ResourceReader.ReadInt32(73060) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73060) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnSenaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtCreditTerm.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73064) Then
-            SwiftHolder.Apply(e, ResourceReader.ReadInt32(73068) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73068) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -201,7 +201,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub OnSeptenaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtFreight.KeyDown
         If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73096) Then
-            SwiftHolder.Apply(e, ResourceReader.ReadInt32(73100) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73100) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub

@@ -30,7 +30,7 @@ Partial Public Class frmInvoiceDetail
 
         Else
 
-            result = KestrelHolder.GetLimit(txtCreditLimit) = ResourceReader.ReadInt32(73132)
+            result = RowCountReader.GetLimit(txtCreditLimit) = ResourceReader.ReadInt32(73132)
             If result Then
                 Dim invalidResult As DialogResult = MessageBox.Show("Invalid value", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Dim termFocused As Boolean = txtCreditTerm.Focus()

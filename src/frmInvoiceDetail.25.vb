@@ -14,7 +14,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles txtSelection.KeyDown
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(73328) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(73332) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73332) <> 0)
             SlotHolder130.Invoke(StringTable2.GetString(11733))
         End If
     End Sub
@@ -42,14 +42,14 @@ Partial Public Class frmInvoiceDetail
     Private Sub ConfirmAndSaveClick(sender As Object, e As EventArgs) Handles chkConfirm.Click
         ' When the selection matches the value read here, the handler returns before anything is
         ' marked.
-        If KestrelHolder.GetLimit(_dataGridView) = ResourceReader.ReadInt32(73344) Then
+        If RowCountReader.GetLimit(_dataGridView) = ResourceReader.ReadInt32(73344) Then
             Exit Sub
         ElseIf BoolConverter.Invoke(chkConfirm) Then
             ' Both branches mark the same entry with the same text; the confirm box only picks the
             ' flag.
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73348) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73348) <> 0)
         Else
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73352) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(_dataGridView), StringTable2.GetString(113577)), ResourceReader.ReadInt32(73352) <> 0)
         End If
     End Sub
 End Class

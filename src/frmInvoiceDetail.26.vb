@@ -27,13 +27,13 @@ Partial Public Class frmInvoiceDetail
             Support.SlotHolder075.Invoke(txtClass3, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass3)), Support.StringTable2.GetString(10638)))
             ' Each setting below comes from a stored integer compared with zero, so every field
             ' can get its own true or false value per branch.
-            Support.DepositHolder.Invoke(txtClass4, Support.ResourceReader.ReadInt32(73356) <> 0)
-            Support.DepositHolder.Invoke(txtClass1, Support.ResourceReader.ReadInt32(73360) <> 0)
-            Support.DepositHolder.Invoke(txtClass5, Support.ResourceReader.ReadInt32(73364) <> 0)
-            Support.DepositHolder.Invoke(txtClass2, Support.ResourceReader.ReadInt32(73368) <> 0)
-            Support.DepositHolder.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73372) <> 0)
-            Support.DepositHolder.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73376) <> 0)
-            Support.DepositHolder.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73380) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass4, Support.ResourceReader.ReadInt32(73356) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass1, Support.ResourceReader.ReadInt32(73360) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass5, Support.ResourceReader.ReadInt32(73364) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass2, Support.ResourceReader.ReadInt32(73368) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73372) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73376) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73380) <> 0)
             ' This goes only to the five reformatted fields. txtClass5 and txtClassTotal keep
             ' their current value.
             Support.BackColorSetter.Invoke(txtClass4, Support.WhiteColorGetter.Invoke())
@@ -51,9 +51,9 @@ Partial Public Class frmInvoiceDetail
             Dim dgv As DataGridViewX = _dataGridView
             ' The three product-grid columns are looked up by name. These keys must match the
             ' grid's column names in both branches.
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73412) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73416) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73420) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73412) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73416) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73420) <> 0)
             dgv = Support.DataGridViewXHolder.Grid
             Support.Holder043.Invoke(txtClass4)
         Else
@@ -64,18 +64,18 @@ Partial Public Class frmInvoiceDetail
             Support.SlotHolder075.Invoke(txtClass2, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass2)), Support.StringTable2.GetString(9062)))
             Support.SlotHolder075.Invoke(txtClass6, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass6)), Support.StringTable2.GetString(9062)))
             Support.SlotHolder075.Invoke(txtClass3, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass3)), Support.StringTable2.GetString(9062)))
-            Support.DepositHolder.Invoke(txtClass4, Support.ResourceReader.ReadInt32(73424) <> 0)
-            Support.DepositHolder.Invoke(txtClass1, Support.ResourceReader.ReadInt32(73428) <> 0)
-            Support.DepositHolder.Invoke(txtClass5, Support.ResourceReader.ReadInt32(73432) <> 0)
-            Support.DepositHolder.Invoke(txtClass2, Support.ResourceReader.ReadInt32(73436) <> 0)
-            Support.DepositHolder.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73440) <> 0)
-            Support.DepositHolder.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73444) <> 0)
-            Support.DepositHolder.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73448) <> 0)
-            Support.BackColorSetter.Invoke(txtClass4, Support.ParcelHolder.Call())
-            Support.BackColorSetter.Invoke(txtClass1, Support.ParcelHolder.Call())
-            Support.BackColorSetter.Invoke(txtClass2, Support.ParcelHolder.Call())
-            Support.BackColorSetter.Invoke(txtClass6, Support.ParcelHolder.Call())
-            Support.BackColorSetter.Invoke(txtClass3, Support.ParcelHolder.Call())
+            Support.EnabledFlagSetter.Invoke(txtClass4, Support.ResourceReader.ReadInt32(73424) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass1, Support.ResourceReader.ReadInt32(73428) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass5, Support.ResourceReader.ReadInt32(73432) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass2, Support.ResourceReader.ReadInt32(73436) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClassTotal, Support.ResourceReader.ReadInt32(73440) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73444) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73448) <> 0)
+            Support.BackColorSetter.Invoke(txtClass4, Support.ReadOnlyBackColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtClass1, Support.ReadOnlyBackColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtClass2, Support.ReadOnlyBackColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtClass6, Support.ReadOnlyBackColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtClass3, Support.ReadOnlyBackColorGetter.Invoke())
             Support.EditableFlagSetter.Invoke(txtClass4, Support.ResourceReader.ReadInt32(73452) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass1, Support.ResourceReader.ReadInt32(73456) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass5, Support.ResourceReader.ReadInt32(73460) <> 0)
@@ -84,9 +84,9 @@ Partial Public Class frmInvoiceDetail
             Support.EditableFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73472) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73476) <> 0)
             Dim dgv As DataGridViewX = _dataGridView
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73480) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73484) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73488) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73480) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73484) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73488) <> 0)
             dgv = Support.DataGridViewXHolder.Grid
             ' Totals are recomputed only in this state. The call runs last, after every field and
             ' column has been switched.

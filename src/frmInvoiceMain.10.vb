@@ -8,7 +8,7 @@ Partial Public Class frmInvoiceMain
     Inherits System.Windows.Forms.Form
 
     Private Sub ConfirmAndBuildGroupSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
-        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.ConfirmDialog)
+        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmDialog)
         Dim groupItem, totalItem, extraItem As GridGroupSummaryItem
 
         ' The grid is loaded only when the database-initialized flag, taken as 1 or 0, differs
@@ -25,7 +25,7 @@ Partial Public Class frmInvoiceMain
 
             GridRefresher.Invoke(gridViewInvMain)
             CostCenters.Invoke(QuantityRounder.Invoke(gridViewInvMain))
-            ShowGroupedColumnsSetter.Invoke(DepartmentHolder.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77852) <> 0)
+            ShowGroupedColumnsSetter.Invoke(ViewOptionsReader.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77852) <> 0)
             ' Each column is looked up by name twice, once per call, so a name with no matching
             ' column fails here.
             GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27406)), ResourceReader.ReadInt32(77856))
@@ -38,23 +38,23 @@ Partial Public Class frmInvoiceMain
             ' name, so that name must exist in the grid.
             groupItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(groupItem, StringTable2.GetString(17178))
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), groupItem)
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), groupItem)
             ' The footer mode is set after the first item is added and before the other two.
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77872), GroupFooterShowMode))
 
             totalItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(totalItem, StringTable2.GetString(137844))
             SummaryTypeSetter.Invoke(totalItem, CType(ResourceReader.ReadInt32(77876), SummaryItemType))
-            ScheduleHolder.Invoke(totalItem, StringTable2.GetString(139273))
-            QuarryHolder.Invoke(totalItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(137844)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), totalItem)
+            SummaryDisplayFormatSetter.Invoke(totalItem, StringTable2.GetString(139273))
+            GroupFooterColumnSetter.Invoke(totalItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(137844)))
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), totalItem)
 
             extraItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(extraItem, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(extraItem, CType(ResourceReader.ReadInt32(77880), SummaryItemType))
-            ScheduleHolder.Invoke(extraItem, StringTable2.GetString(139318))
-            QuarryHolder.Invoke(extraItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(18436)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), extraItem)
+            SummaryDisplayFormatSetter.Invoke(extraItem, StringTable2.GetString(139318))
+            GroupFooterColumnSetter.Invoke(extraItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(18436)))
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), extraItem)
         End If
     End Sub
 
@@ -80,24 +80,24 @@ Partial Public Class frmInvoiceMain
 
                 ' Nothing is written unless the dialog result equals the configured value, so
                 ' cancelling skips both the export and opening the file.
-                If CInt(BranchHolder.Invoke(SaveFD)) = ResourceReader.ReadInt32(77900) Then
+                If CInt(DialogShower.Invoke(SaveFD)) = ResourceReader.ReadInt32(77900) Then
                     ' The chosen path decides which of the two export calls writes the grid.
-                    If SlotHolder106.Execute(Formatter.Execute(AuditHolder.Invoke(SaveFD), ResourceReader.ReadInt32(77904)), StringTable2.GetString(33918), ResourceReader.ReadInt32(77908) <> 0) = ResourceReader.ReadInt32(77912) Then
-                        GridXlsExporter.Invoke(gridInvMain, AuditHolder.Invoke(SaveFD))
+                    If SlotHolder106.Execute(Formatter.Execute(FileDialogFileNameReader.Invoke(SaveFD), ResourceReader.ReadInt32(77904)), StringTable2.GetString(33918), ResourceReader.ReadInt32(77908) <> 0) = ResourceReader.ReadInt32(77912) Then
+                        GridXlsExporter.Invoke(gridInvMain, FileDialogFileNameReader.Invoke(SaveFD))
                     Else
-                        GridXlsxExporter.Invoke(gridInvMain, AuditHolder.Invoke(SaveFD))
+                        GridXlsxExporter.Invoke(gridInvMain, FileDialogFileNameReader.Invoke(SaveFD))
                     End If
 
                     ' The file is opened only after the export call returns, so the file is
                     ' complete before it is opened. The returned process is not waited on.
-                    Using Processrun As System.Diagnostics.Process = ProcessStarter.Execute(AuditHolder.Invoke(SaveFD))
+                    Using Processrun As System.Diagnostics.Process = ProcessStarter.Execute(FileDialogFileNameReader.Invoke(SaveFD))
                     End Using
                 End If
 
             Catch ex As Exception
                 ' Any failure in the dialog, export or open is shown in a message box and does not
                 ' propagate.
-                Dim result As DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+                Dim result As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
             ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77924) <> 0)
@@ -120,7 +120,7 @@ Partial Public Class frmInvoiceMain
             DialogFileNameSetter.Invoke(SaveFD, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
             ReportFilter.Invoke(SaveFD, ResourceReader.ReadInt32(77936) <> 0)
 
-            If CInt(BranchHolder.Invoke(SaveFD)) = ResourceReader.ReadInt32(77940) Then
+            If CInt(DialogShower.Invoke(SaveFD)) = ResourceReader.ReadInt32(77940) Then
                 ' This view setting is changed before the link is built and is not changed back in
                 ' this method.
                 PrintAutoWidthSetter.Invoke(ControlAccessor.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77944) <> 0)
@@ -128,14 +128,14 @@ Partial Public Class frmInvoiceMain
                 PrintSys = PrintingSystemFactory.Execute()
                 Rpt = ListItemFactory.Execute(PrintSys)
                 Try
-                BellHolder.Invoke(Rpt, gridInvMain)
+                PrintLinkComponentSetter.Invoke(Rpt, gridInvMain)
 
                 ' The link is built over gridInvMain first, and this call runs before the file is
                 ' written to the chosen path.
                 PrintLinkDocumentCreator.Invoke(Rpt)
-                PdfExporter.Invoke(PrintingSystemReader.Invoke(Rpt), AuditHolder.Invoke(SaveFD))
+                PdfExporter.Invoke(PrintingSystemReader.Invoke(Rpt), FileDialogFileNameReader.Invoke(SaveFD))
 
-                Using Processrun As System.Diagnostics.Process = ProcessStarter.Execute(AuditHolder.Invoke(SaveFD))
+                Using Processrun As System.Diagnostics.Process = ProcessStarter.Execute(FileDialogFileNameReader.Invoke(SaveFD))
                 End Using
                 Finally
                     Rpt.Dispose()
@@ -144,7 +144,7 @@ Partial Public Class frmInvoiceMain
             End If
 
             Catch ex As Exception
-                Dim result As DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+                Dim result As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
             ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77948) <> 0)
@@ -152,7 +152,7 @@ Partial Public Class frmInvoiceMain
     End Sub
 
     Private Sub InitializeInvoiceSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchNumber.Click
-        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SummaryDialog)
+        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.SummaryDialog)
 
         If If(DatabaseModule.IsInitialized, 1, 0) <> ResourceReader.ReadInt32(77952) Then
             GridBinder.Invoke(gridInvMain, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(77956)), AppFlags.CurrentFlag))
@@ -166,16 +166,16 @@ Partial Public Class frmInvoiceMain
             Dim SumItem As GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(SumItem, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(SumItem, CType(ResourceReader.ReadInt32(77968), SummaryItemType))
-            ScheduleHolder.Invoke(SumItem, StringTable2.GetString(31885))
+            SummaryDisplayFormatSetter.Invoke(SumItem, StringTable2.GetString(31885))
             ' This first item, unlike Sum2, is not tied to a column.
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), SumItem)
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), SumItem)
 
             Dim Sum2 As GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(Sum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(Sum2, CType(ResourceReader.ReadInt32(77972), SummaryItemType))
-            ScheduleHolder.Invoke(Sum2, StringTable2.GetString(31930))
-            QuarryHolder.Invoke(Sum2, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27584)))
-            ItemHolder.Invoke(QuantityRounder.Invoke(gridViewInvMain), Sum2)
+            SummaryDisplayFormatSetter.Invoke(Sum2, StringTable2.GetString(31930))
+            GroupFooterColumnSetter.Invoke(Sum2, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27584)))
+            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), Sum2)
         End If
     End Sub
 

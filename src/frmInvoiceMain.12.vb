@@ -19,7 +19,7 @@ Partial Public Class frmInvoiceMain
     ''' </summary>
     Private Sub InitializeInvoiceGrid2()
 
-        RowMultiSelectOptionSetter.Invoke(QuailHolder.Invoke(gvInvoice), ResourceReader.ReadInt32(78576) <> 0)
+        RowMultiSelectOptionSetter.Invoke(SelectionOptionsReader.Invoke(gvInvoice), ResourceReader.ReadInt32(78576) <> 0)
         ExtraCharges.Invoke(pnlInvoice, ResourceReader.ReadInt32(78580) <> 0)
 
         Dim col As GridColumn = GridColumnFactory.Invoke()
@@ -105,15 +105,15 @@ Partial Public Class frmInvoiceMain
         ' This view is taken from gcInvoice through GridViewDirectCaster, while the rest of the
         ' method works on gvInvoice directly.
         Dim view As GridView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(gcInvoice))
-        DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(78712) <> 0)
+        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(78712) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(78716) <> 0)
-        SupplierHolder.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(78720) <> 0)
-        TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(78724) <> 0)
+        FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(78720) <> 0)
+        TableOrders.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(78724) <> 0)
 
         ' This sort looks up its column by the same StringTable2 entry 17178 used when that column
         ' was created above, so it must run after that column exists, and changing one key means
         ' changing the other.
-        IbisHolder.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoice), StringTable2.GetString(17178)), CType(ResourceReader.ReadInt32(78728), ColumnSortOrder))
+        ColumnSortOrderSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoice), StringTable2.GetString(17178)), CType(ResourceReader.ReadInt32(78728), ColumnSortOrder))
         AppearanceForeColorSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gvInvoice)), GiftWrapOptions.Create())
         AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gvInvoice)), DefaultFontFactory.Create())
         ' Every font here uses family string 538, so that one entry changes the whole grid's
@@ -130,15 +130,15 @@ Partial Public Class frmInvoiceMain
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78764)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78768)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78772)))
-        WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(gvInvoice), ResourceReader.ReadInt32(78776) <> 0)
-        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice))), CType(ResourceReader.ReadInt32(78780), WordWrap))
-        PagerHolder.Invoke(DepartmentHolder.Invoke(gvInvoice), CType(ResourceReader.ReadInt32(78784), DefaultBoolean))
-        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(gvInvoice), CType(ResourceReader.ReadInt32(78788), DefaultBoolean))
-        TernHolder.Invoke(DepartmentHolder.Invoke(gvInvoice), ResourceReader.ReadInt32(78792) <> 0)
+        RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(gvInvoice), ResourceReader.ReadInt32(78776) <> 0)
+        WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice))), CType(ResourceReader.ReadInt32(78780), WordWrap))
+        VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(gvInvoice), CType(ResourceReader.ReadInt32(78784), DefaultBoolean))
+        HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(gvInvoice), CType(ResourceReader.ReadInt32(78788), DefaultBoolean))
+        RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(gvInvoice), ResourceReader.ReadInt32(78792) <> 0)
         FocusRectStyleSetter.Invoke(gvInvoice, CType(ResourceReader.ReadInt32(78796), DrawFocusRectStyle))
         UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice))), ResourceReader.ReadInt32(78800) <> 0)
-        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(gvInvoice), ResourceReader.ReadInt32(78804) <> 0)
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(gvInvoice), ResourceReader.ReadInt32(78808) <> 0)
+        FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(gvInvoice), ResourceReader.ReadInt32(78804) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(gvInvoice), ResourceReader.ReadInt32(78808) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gvInvoice), CType(ResourceReader.ReadInt32(78812), GroupFooterShowMode))
 
     End Sub

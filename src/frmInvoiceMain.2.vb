@@ -23,7 +23,7 @@ Partial Public Class frmInvoiceMain
             Call LoadInvoiceGrid()
         End If
         DatabaseModule.LongValue = ConstantTable.ReadInt32(74928)
-        ServiceChargeHolder.Attach(Me, ConstantTable.ReadInt32(74932) <> 0)
+        KeyPreviewSetter.Invoke(Me, ConstantTable.ReadInt32(74932) <> 0)
         ' The flag is written last so the check above sees it as it stood when the form opened.
         DatabaseModule.IsUpdating = ConstantTable.ReadInt32(74936) <> 0
     End Sub
@@ -58,18 +58,18 @@ Partial Public Class frmInvoiceMain
     ''' </summary>
     Private Sub ApplyFormDefaults(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CByte throws OverflowException if the stored value lies outside 0 to 255.
-        FuelHolder.Run(LocaleHolder.Run(StringTable2.GetString(538), ConstantTable.ReadSingle(74968), CType(ConstantTable.ReadInt32(74972), System.Drawing.FontStyle), CType(ConstantTable.ReadInt32(74976), System.Drawing.GraphicsUnit), CByte(ConstantTable.ReadInt32(74980))))
+        WindowFontHolder.Invoke(CharSetFontFactory.Invoke(StringTable2.GetString(538), ConstantTable.ReadSingle(74968), CType(ConstantTable.ReadInt32(74972), System.Drawing.FontStyle), CType(ConstantTable.ReadInt32(74976), System.Drawing.GraphicsUnit), CByte(ConstantTable.ReadInt32(74980))))
         ControlBoxSetter.Invoke(Me, ConstantTable.ReadInt32(74984) <> 0)
-        VesperHolder.Attach(Me, ConstantTable.ReadInt32(74988) <> 0)
-        DrinkHolder.Attach(Me, ConstantTable.ReadInt32(74992) <> 0)
-        DimensionHolder.Attach(Me, CType(ConstantTable.ReadInt32(74996), System.Windows.Forms.FormBorderStyle))
-        CurrencyHolder.Attach(Me, StringTable2.GetString(27277))
+        MaximizeBoxSetter.Invoke(Me, ConstantTable.ReadInt32(74988) <> 0)
+        MinimizeBoxSetter.Invoke(Me, ConstantTable.ReadInt32(74992) <> 0)
+        FormBorderStyleSetter.Invoke(Me, CType(ConstantTable.ReadInt32(74996), System.Windows.Forms.FormBorderStyle))
+        WindowCaptionSetter.Attach(Me, StringTable2.GetString(27277))
         DatabaseModule.IsUpdating = ConstantTable.ReadInt32(75000) <> 0
-        ModuleHolder.Attach(SearchDateControl, "")
-        AddressHolder.Attach(ChkSearchProduct, CompanyHolder.Attach(SearchDateControl) + ControlWidthReader.Invoke(SearchDateControl) + ConstantTable.ReadInt32(75004))
+        ControlTextWriter.Invoke(SearchDateControl, "")
+        ControlLeftSetter.Invoke(ChkSearchProduct, ControlLeftReader.Invoke(SearchDateControl) + ControlWidthReader.Invoke(SearchDateControl) + ConstantTable.ReadInt32(75004))
         Holder043.Attach(FirstInputControl)
         Call InitializeInvoiceGrid()
-        DiscountRule.Attach(InvoiceDateControl, YearEndHolder.Run())
+        DiscountRule.Attach(InvoiceDateControl, ControlFaceColorGetter.Invoke())
     End Sub
 
 #End Region

@@ -42,14 +42,14 @@ Partial Public Class frmInvoiceMain
             DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(104209) & SelfHolder007.Execute(RecordStore.Defaults.Current) & StringTable2.GetString(104120)
         End If
         Try
-            If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(75156) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-            lngRecordCount = IngredientHolder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), txtDetail)
+            If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(75156) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
+            lngRecordCount = GridDataSetBinder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), txtDetail)
             If If(lngRecordCount = ResourceReader.ReadInt32(75160), 1, 0) = ResourceReader.ReadInt32(75164) Then
-                ModuleHolder.Invoke(lblRecordCount, StringTable2.GetString(29531) & SlotHolder026.Execute(lngRecordCount, StringTable2.GetString(35940)) & StringTable2.GetString(35949))
+                ControlTextWriter.Invoke(lblRecordCount, StringTable2.GetString(29531) & SlotHolder026.Execute(lngRecordCount, StringTable2.GetString(35940)) & StringTable2.GetString(35949))
             Else
-                ModuleHolder.Invoke(lblRecordCount, StringTable2.GetString(35966))
+                ControlTextWriter.Invoke(lblRecordCount, StringTable2.GetString(35966))
             End If
-            AddressHolder.Invoke(lblInfo, CompanyHolder.Invoke(lblRecordCount) + ControlWidthReader.Invoke(lblRecordCount) + ResourceReader.ReadInt32(75168))
+            ControlLeftSetter.Invoke(lblInfo, ControlLeftReader.Invoke(lblRecordCount) + ControlWidthReader.Invoke(lblRecordCount) + ResourceReader.ReadInt32(75168))
             objMainView = txtDetail_DetailGrid
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75172)), StringTable2.GetString(27322))
             ReceiptPrinter2.Invoke(Holder1032.Invoke(UnitHolder.Invoke(objMainView), ResourceReader.ReadInt32(75176)), CBool(ResourceReader.ReadInt32(75180)))
@@ -76,44 +76,44 @@ Partial Public Class frmInvoiceMain
             Next
             GridViewInfo = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(txtDetail))
             objDetailView = GridViewInfo
-            DeliveryRoutes.Invoke(DepartmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75304)))
+            DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75304)))
             GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75308)))
-            SupplierHolder.Invoke(AppointmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75312)))
-            TableOrders.Invoke(AppointmentHolder.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75316)))
+            FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75312)))
+            TableOrders.Invoke(MenuOptionsReader.Invoke(objDetailView), CBool(ResourceReader.ReadInt32(75316)))
             objDetailView = SharedGridViewHolder.Grid
             objChildView = txtDetail_DetailGrid
             AutoWidthSetter.Invoke(objChildView, ResourceReader.ReadInt32(75320))
             ImportReader.Invoke(objChildView, ResourceReader.ReadInt32(75324))
-            WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75328)))
-            TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(objChildView))), CType(ResourceReader.ReadInt32(75332), WordWrap))
-            PagerHolder.Invoke(DepartmentHolder.Invoke(objChildView), CType(ResourceReader.ReadInt32(75336), DefaultBoolean))
-            HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(objChildView), CType(ResourceReader.ReadInt32(75340), DefaultBoolean))
-            TernHolder.Invoke(DepartmentHolder.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75344)))
+            RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75328)))
+            WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(objChildView))), CType(ResourceReader.ReadInt32(75332), WordWrap))
+            VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(objChildView), CType(ResourceReader.ReadInt32(75336), DefaultBoolean))
+            HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(objChildView), CType(ResourceReader.ReadInt32(75340), DefaultBoolean))
+            RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75344)))
             FocusRectStyleSetter.Invoke(objChildView, CType(ResourceReader.ReadInt32(75348), DrawFocusRectStyle))
             UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(objChildView))), CBool(ResourceReader.ReadInt32(75352)))
-            FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75356)))
-            YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75360)))
+            FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75356)))
+            FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CBool(ResourceReader.ReadInt32(75360)))
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(objChildView), CType(ResourceReader.ReadInt32(75364), GroupFooterShowMode))
             objChildView = SharedGridViewHolder.Grid
             objMainView = SharedGridViewHolder.Grid
         Catch objErr As Exception
-            MsgBox(ExceptionMessage.Invoke(objErr), CType(ResourceReader.ReadInt32(75368), MsgBoxStyle), PayloadHolder.Payload)
+            MsgBox(ExceptionMessage.Invoke(objErr), CType(ResourceReader.ReadInt32(75368), MsgBoxStyle), NothingHolder.Payload)
         End Try
         SlotHolder075.Invoke(txtSearch, "")
         Holder043.Invoke(txtSearch)
         GridRefresher.Invoke(txtDetail_DetailGrid)
         CostCenters.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid))
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(txtDetail_DetailGrid), CBool(ResourceReader.ReadInt32(75372)))
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(txtDetail_DetailGrid), CBool(ResourceReader.ReadInt32(75372)))
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75376), GroupFooterShowMode))
         colSummary1 = GridColumnFactory.Invoke()
         colSummary1 = CypressHolder.Invoke(UnitHolder.Invoke(txtDetail_DetailGrid), StringTable2.GetString(27584))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(colSummary1), CType(ResourceReader.ReadInt32(75380), SummaryItemType))
-        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(colSummary1), StringTable2.GetString(31518))
-        WatermarkHolder.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75384), SummaryItemType), StringTable2.GetString(27584))
+        SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(colSummary1), StringTable2.GetString(31518))
+        GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75384), SummaryItemType), StringTable2.GetString(27584))
         colSummary2 = GridColumnFactory.Invoke()
         colSummary2 = CypressHolder.Invoke(UnitHolder.Invoke(txtDetail_DetailGrid), StringTable2.GetString(55459))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(colSummary2), CType(ResourceReader.ReadInt32(75388), SummaryItemType))
-        ScheduleHolder.Invoke(ColumnSummaryItemGetter.Invoke(colSummary2), StringTable2.GetString(31559))
-        WatermarkHolder.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75392), SummaryItemType), StringTable2.GetString(55459))
+        SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(colSummary2), StringTable2.GetString(31559))
+        GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(txtDetail_DetailGrid), CType(ResourceReader.ReadInt32(75392), SummaryItemType), StringTable2.GetString(55459))
     End Sub
 End Class

@@ -17,7 +17,7 @@ Partial Public Class frmInvoiceMain
 
       ' The integer is cast straight to GroupFooterShowMode, so a stored value outside that enum
       ' is not caught here.
-      Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76388) <> 0)
+      Support.FooterVisibilitySetter.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76388) <> 0)
 
       Support.GroupFooterModeSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76392), GroupFooterShowMode))
 
@@ -31,9 +31,9 @@ Partial Public Class frmInvoiceMain
       ' must be made in both places.
       Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalInclTax), CType(Support.ResourceReader.ReadInt32(76396), DevExpress.Data.SummaryItemType))
 
-      Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalInclTax), Support.StringTable2.GetString(31600))
+      Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalInclTax), Support.StringTable2.GetString(31600))
 
-      Dim sumTotalInclTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
+      Dim sumTotalInclTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
 
       colTotalExclCurTax = Support.GridColumnFactory.Invoke()
 
@@ -41,9 +41,9 @@ Partial Public Class frmInvoiceMain
 
       Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalExclCurTax), CType(Support.ResourceReader.ReadInt32(76404), DevExpress.Data.SummaryItemType))
 
-      Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalExclCurTax), Support.StringTable2.GetString(31518))
+      Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalExclCurTax), Support.StringTable2.GetString(31518))
 
-      Dim sumTotalExclCurTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
+      Dim sumTotalExclCurTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
 
       Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
@@ -53,9 +53,9 @@ Partial Public Class frmInvoiceMain
 
       Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), CType(Support.ResourceReader.ReadInt32(76412), DevExpress.Data.SummaryItemType))
 
-      Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
+      Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
-      Dim sumNonCreditTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
+      Dim sumNonCreditTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
       End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class frmInvoiceMain
 
       Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(GrdView))
 
-        Support.YarrowHolder.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76420) <> 0)
+        Support.FooterVisibilitySetter.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76420) <> 0)
 
         Support.GroupFooterModeSetter.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76424), GroupFooterShowMode))
 
@@ -78,9 +78,9 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotal), CType(Support.ResourceReader.ReadInt32(76428), DevExpress.Data.SummaryItemType))
 
-        Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotal), Support.StringTable2.GetString(31518))
+        Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotal), Support.StringTable2.GetString(31518))
 
-        Dim sumTotal As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
+        Dim sumTotal As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
 
         Dim colTax As DevExpress.XtraGrid.Columns.GridColumn
 
@@ -90,9 +90,9 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), CType(Support.ResourceReader.ReadInt32(76436), DevExpress.Data.SummaryItemType))
 
-        Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
+        Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
-        Dim sumNonCreditTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
+        Dim sumNonCreditTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
         Dim colCurTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
@@ -100,9 +100,9 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colCurTax), CType(Support.ResourceReader.ReadInt32(76444), DevExpress.Data.SummaryItemType))
 
-        Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colCurTax), Support.StringTable2.GetString(31518))
+        Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colCurTax), Support.StringTable2.GetString(31518))
 
-        Dim sumCurTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
+        Dim sumCurTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
 
         colTax = Support.GridColumnFactory.Invoke()
 
@@ -110,9 +110,9 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryTypeSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTax), CType(Support.ResourceReader.ReadInt32(76452), DevExpress.Data.SummaryItemType))
 
-        Support.ScheduleHolder.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTax), Support.StringTable2.GetString(31518))
+        Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTax), Support.StringTable2.GetString(31518))
 
-        Dim sumTax As GridGroupSummaryItem = Support.WatermarkHolder.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
+        Dim sumTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
 
     End Sub
 
@@ -129,14 +129,14 @@ Partial Public Class frmInvoiceMain
         ' its host form and dock style.
         If DirectCast(Support.ReminderQueue.Run(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
             Dim frmDetail As frmInvoiceDetail = Support.ReportContext.ActiveDocument.DetailForm
-            Support.ServiceChargeHolder.Invoke(frmDetail, Support.ResourceReader.ReadInt32(76460) <> 0)
+            Support.KeyPreviewSetter.Invoke(frmDetail, Support.ResourceReader.ReadInt32(76460) <> 0)
             frmDetail = Support.InvoiceDetailFormHolder.Form
         Else
             Dim frmDetailNew As frmInvoiceDetail = Support.ReportContext.ActiveDocument.DetailForm
             Support.AboutBox.Invoke(frmDetailNew, Support.ReportContext.ActiveDocument.HostForm)
-            Support.ServiceChargeHolder.Invoke(frmDetailNew, Support.ResourceReader.ReadInt32(76464) <> 0)
+            Support.KeyPreviewSetter.Invoke(frmDetailNew, Support.ResourceReader.ReadInt32(76464) <> 0)
             Support.TerminalLock.Invoke(frmDetailNew, CType(Support.ResourceReader.ReadInt32(76468), System.Windows.Forms.DockStyle))
-            Support.HotelHolder.Invoke(frmDetailNew)
+            Support.WindowShower.Invoke(frmDetailNew)
             frmDetailNew = Support.InvoiceDetailFormHolder.Form
         End If
     End Sub
@@ -182,12 +182,12 @@ Partial Public Class frmInvoiceMain
             Else
                 Support.GridBinder.Invoke(GrdInvoices, BuildInvoiceTable(Support.ResourceReader.ReadInt32(76508) <> 0, Support.ResourceReader.ReadInt32(76512)))
                 ConfigureGridColumns()
-                Support.LayoutHolder.Invoke(Me)
+                Support.FormLayoutPerformer.Invoke(Me)
             End If
         Catch ex As Exception
             ' Any failure in binding or setup ends in a message box whose text is built from a
             ' fixed string and the exception.
-            Support.RoomHolder.Run(Support.DayHolder.Run(Support.StringTable2.GetString(31870), Support.ConsignmentHolder.Invoke(ex)), Support.StringTable2.GetString(3688), CType(Support.ResourceReader.ReadInt32(76516), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(76520), MessageBoxIcon))
+            Support.MessageBoxShower.Invoke(Support.DayHolder.Run(Support.StringTable2.GetString(31870), Support.ExceptionMessageReader.Invoke(ex)), Support.StringTable2.GetString(3688), CType(Support.ResourceReader.ReadInt32(76516), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(76520), MessageBoxIcon))
         End Try
     End Sub
 
@@ -197,7 +197,7 @@ Partial Public Class frmInvoiceMain
     ''' </summary>
     Private Sub LoadInvoiceData(sender As Object, e As EventArgs) Handles btnEdit.Click, dgv.DoubleClick
         ' When the grid test matches the stored value, nothing is read and no flag changes.
-        Dim skip As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76524)
+        Dim skip As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76524)
         If skip Then
         Else
             Try
@@ -213,7 +213,7 @@ Partial Public Class frmInvoiceMain
                 Support.DatabaseModule.IsExported = Support.ResourceReader.ReadInt32(76536) <> 0
                 ' The same grid test as at the start runs again after IsExported is written; if it
                 ' matches now, the handler exits with IsExported already changed.
-                skip = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.PortalHolder.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76540)
+                skip = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76540)
                 If skip Then
                     Exit Sub
                 End If

@@ -227,18 +227,18 @@ Partial Public Class frmInvoiceMain
         SaveAndOpenExportedFile(sender, e)
     End Sub
 
-    ''' <summary>Closing the list disposes it and refreshes it, as ObjectDisposer and XericHolder do.</summary>
+    ''' <summary>Closing the list disposes it and refreshes it, as ObjectDisposer and FormRedrawer do.</summary>
     Private Sub CheckUpdate_Bill(ByVal window As Form)
         ObjectDisposer.Invoke(window)
     End Sub
 
     Private Sub unSelectToolMain(ByVal window As Form)
-        XericHolder.Invoke(window)
+        FormRedrawer.Invoke(window)
     End Sub
 
     ''' <summary>Shows the message window and returns the user's answer.</summary>
     Private Function ShowInvoicesReport(ByVal window As Form) As DialogResult
-        Return MeterHolder.Invoke(window)
+        Return ModalDialogShower.Invoke(window)
     End Function
 
     ''' <summary>Compares the two texts, as SlotHolder106 does.</summary>

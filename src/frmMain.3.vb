@@ -17,26 +17,26 @@ Partial Public Class frmMain
         Dim storedValue As Integer
         Dim setting As String
         Try
-            ' ConnectionOpener is applied to the connection only when YewHolder's result matches the
+            ' ConnectionOpener is applied to the connection only when ConnectionStateReader's result matches the
             ' stored constant. Otherwise the connection is used as it stands.
-            If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ReadInt32(82088) Then
+            If CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ReadInt32(82088) Then
                 ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
             ' Command and reader are held in DatabaseModule's shared fields rather than locals, so
             ' they replace whatever those fields held before.
-            DatabaseModule.Command = JuniperHolder.Execute(GetString(149265), DatabaseModule.Connection)
+            DatabaseModule.Command = ConnectionCommandFactory.Invoke(GetString(149265), DatabaseModule.Connection)
             DatabaseModule.Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             Try
-            ' Every row is read, and storedValue is overwritten on each row where RavenHolder is
+            ' Every row is read, and storedValue is overwritten on each row where ReaderHasRowsChecker is
             ' true, so the last such row wins. If no row qualifies, storedValue keeps its Integer
             ' default of 0 for the comparison in the second block.
             While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
-                If RavenHolder.Invoke(DatabaseModule.Reader) Then
+                If ReaderHasRowsChecker.Invoke(DatabaseModule.Reader) Then
                     ' The chain ends in CInt, which rounds a fraction to the nearest even integer
                     ' (2.5 gives 2, 3.5 gives 4). It throws if the value cannot be converted or is
                     ' outside the Int32 range. Either throw lands in the catch below, and
                     ' storedValue keeps the value it had before this row.
-                    storedValue = CInt(WholeNumberRounder.Execute(RowanHolder.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, GetString(149354))))))
+                    storedValue = CInt(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, GetString(149354))))))
                 End If
             End While
             Finally
@@ -44,13 +44,13 @@ Partial Public Class frmMain
             ObjectDisposer.Invoke(DatabaseModule.Command)
             End Try
         Catch ex As Exception
-            ' The message text comes from the exception through ConsignmentHolder. Buttons and
+            ' The message text comes from the exception through ExceptionMessageReader. Buttons and
             ' icon are cast from stored integers; CType to an enum does not range-check, so an
             ' out-of-range value still casts without error.
-            MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), GetString(3688), CType(ReadInt32(82092), MessageBoxButtons), CType(ReadInt32(82096), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), GetString(3688), CType(ReadInt32(82092), MessageBoxButtons), CType(ReadInt32(82096), MessageBoxIcon))
             ' Mirrors the check before the query: ColorTheme is applied to the connection only
-            ' when YewHolder's result matches this constant.
-            If CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ReadInt32(82100) Then
+            ' when ConnectionStateReader's result matches this constant.
+            If CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ReadInt32(82100) Then
                 ColorTheme.Invoke(DatabaseModule.Connection)
             End If
             ' If ProjectErrorClearer returns, execution falls through to the second block with storedValue as
@@ -62,14 +62,14 @@ Partial Public Class frmMain
             ' Read once into a local and reused in all three tests below.
             setting = SettingsStore.ReadValue(_productCode, GetString(149375), "")
             ' Any one of three tests sends control into the upgrade branch: the SlotHolder106 test
-            ' on the setting, the setting's RowanHolder value against a stored double, or
+            ' on the setting, the setting's LeadingNumberParser value against a stored double, or
             ' storedValue from the first block. VB's Or does not short-circuit, so whenever this
-            ' line runs, RowanHolder.Execute(setting) is evaluated even if the first test already
+            ' line runs, LeadingNumberParser.Invoke(setting) is evaluated even if the first test already
             ' matches.
-            If SlotHolder106.Execute(setting, "", ReadInt32(82104) <> 0) = ReadInt32(82108) Or If(RowanHolder.Execute(setting) = ReadDouble(82112), 1, 0) = ReadInt32(82120) Or If(storedValue = ReadInt32(82124), 1, 0) = ReadInt32(82128) Then
+            If SlotHolder106.Execute(setting, "", ReadInt32(82104) <> 0) = ReadInt32(82108) Or If(LeadingNumberParser.Invoke(setting) = ReadDouble(82112), 1, 0) = ReadInt32(82120) Or If(storedValue = ReadInt32(82124), 1, 0) = ReadInt32(82128) Then
                 ' The status form passed here reaches FormCloser only at the end of this branch,
                 ' after all steps.
-                MeterHolder.Invoke(ReportContext.ActiveDocument.StatusForm)
+                ModalDialogShower.Invoke(ReportContext.ActiveDocument.StatusForm)
 
                 ' Each step follows one pattern. SlotHolder135 is asked about a pair of strings,
                 ' its Boolean result becomes 1 or 0 and is compared with the step's own constant,
@@ -156,14 +156,14 @@ Partial Public Class frmMain
                 ' Uses TableExistenceChecker with a single string, unlike the paired SlotHolder135 checks
                 ' around it.
                 If If(TableExistenceChecker.Invoke(Me, GetString(152796)), 1, 0) = ReadInt32(82192) Then
-                    TableHolder.Invoke(Me)
+                    InvoiceBillTableCreator.Invoke(Me)
                 End If
-                ' The sheet form is passed to MeterHolder only after CounterSheets runs.
+                ' The sheet form is passed to ModalDialogShower only after CounterSheets runs.
                 ' PendingEventsProcessor follows it here, just as it follows the finish form at the end of
                 ' the branch.
                 If If(TableExistenceChecker.Invoke(Me, GetString(152817)), 1, 0) = ReadInt32(82196) Then
                     CounterSheets.Invoke(Me)
-                    MeterHolder.Invoke(ReportContext.ActiveDocument.SheetForm)
+                    ModalDialogShower.Invoke(ReportContext.ActiveDocument.SheetForm)
                     PendingEventsProcessor.Execute()
                 End If
                 If If(SlotHolder135.Invoke(Me, GetString(152796), GetString(87936)), 1, 0) = ReadInt32(82200) Then
@@ -656,26 +656,26 @@ Partial Public Class frmMain
                     InstanceHolder001.Invoke(Me, DatabaseModule.SqlText)
                     FareHolder.Invoke(Me, GetString(173833))
                 End If
-                ' This step ends with ZincHolder on _database instead of FareHolder on Me, so its
+                ' This step ends with SqlStatementRunner on _database instead of FareHolder on Me, so its
                 ' second text goes to a different target.
                 If If(SlotHolder135.Invoke(Me, GetString(151719), GetString(27700)), 1, 0) = ReadInt32(82576) Then
                     DatabaseModule.SqlText = GetString(173908)
                     InstanceHolder001.Invoke(Me, DatabaseModule.SqlText)
                     DatabaseModule.SqlText = GetString(174019)
-                    ZincHolder.Invoke(_database, DatabaseModule.SqlText)
+                    SqlStatementRunner.Invoke(_database, DatabaseModule.SqlText)
                 End If
                 If If(SlotHolder135.Invoke(Me, GetString(150081), GetString(113704)), 1, 0) = ReadInt32(82580) Then
                     DatabaseModule.SqlText = GetString(174195)
                     InstanceHolder001.Invoke(Me, DatabaseModule.SqlText)
                     FareHolder.Invoke(Me, GetString(174329))
                 End If
-                ' Same shape as the ZincHolder step above: InstanceHolder001 on Me, then
-                ' ZincHolder on _database.
+                ' Same shape as the SqlStatementRunner step above: InstanceHolder001 on Me, then
+                ' SqlStatementRunner on _database.
                 If If(SlotHolder135.Invoke(Me, GetString(169413), GetString(27700)), 1, 0) = ReadInt32(82584) Then
                     DatabaseModule.SqlText = GetString(174408)
                     InstanceHolder001.Invoke(Me, DatabaseModule.SqlText)
                     DatabaseModule.SqlText = GetString(174523)
-                    ZincHolder.Invoke(_database, DatabaseModule.SqlText)
+                    SqlStatementRunner.Invoke(_database, DatabaseModule.SqlText)
                 End If
                 If If(SlotHolder135.Invoke(Me, GetString(174711), GetString(53558)), 1, 0) = ReadInt32(82588) Then
                     DatabaseModule.SqlText = GetString(174734)
@@ -723,10 +723,10 @@ Partial Public Class frmMain
                 Else
                     FareHolder.Invoke(Me, GetString(176051))
                 End If
-                ' The status form given to MeterHolder at the top of the branch is closed before
+                ' The status form given to ModalDialogShower at the top of the branch is closed before
                 ' the finish form is shown.
                 FormCloser.Invoke(ReportContext.ActiveDocument.StatusForm)
-                MeterHolder.Invoke(ReportContext.ActiveDocument.FinishForm)
+                ModalDialogShower.Invoke(ReportContext.ActiveDocument.FinishForm)
                 PendingEventsProcessor.Execute()
             Else
                 SettingsStore.WriteValue(_productCode, GetString(149375), GetString(175937))

@@ -16,10 +16,10 @@ Partial Public Class frmMain
 
     Private Sub LoadWindowSettings(sender As Object, e As System.EventArgs) Handles swToolBar.ValueChanged
         If BarcodeReader.Invoke(Me.barManager) Then
-            QuinceHolder.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82980) <> 0)
+            MenuItemVisibilitySetter.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82980) <> 0)
             _isInitialized = ResourceReader.ReadInt32(82984) <> 0
         Else
-            QuinceHolder.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82988) <> 0)
+            MenuItemVisibilitySetter.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82988) <> 0)
             _isInitialized = ResourceReader.ReadInt32(82992) <> 0
         End If
         ' Stored under the same key string that SaveBooleanOption writes.
@@ -94,8 +94,8 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ApplyThemeSettings(ByVal btChangeSkin As Byte, ByVal c1 As System.Drawing.Color, ByVal c2 As System.Drawing.Color, ByRef rStyle As eStyle)
         Me.StyleManager1.ManagerStyle = rStyle
-        LocationHolder.Invoke(Me.RibbonControl1, c1)
-        PurchaseHolder.Invoke(Me.barManager, c2)
+        RibbonBackColorSetter.Invoke(Me.RibbonControl1, c1)
+        BarManagerBackColorSetter.Invoke(Me.barManager, c2)
         Me.itemOffice2016.Checked = ResourceReader.ReadInt32(83052) <> 0
         Me.itemOffice2010Blue.Checked = ResourceReader.ReadInt32(83056) <> 0
         Me.itemOffice2007Blue.Checked = ResourceReader.ReadInt32(83060) <> 0

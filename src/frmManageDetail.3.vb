@@ -8,7 +8,7 @@ Partial Public Class frmManageDetail
 
       ' The font family name here is the same one used for the grid font in ConfigureGridView, so
       ' the form and grid change together.
-      FuelHolder.Evaluate(LocaleHolder.Evaluate(StringTable2.GetString(538), _
+      WindowFontHolder.Invoke(CharSetFontFactory.Invoke(StringTable2.GetString(538), _
                 ResourceReader.ReadSingle(84716), _
                 CType(ResourceReader.ReadInt32(84720), System.Drawing.FontStyle), _
                 CType(ResourceReader.ReadInt32(84724), System.Drawing.GraphicsUnit), _
@@ -37,9 +37,9 @@ Partial Public Class frmManageDetail
          ' Only this mode moves btnSelect. The same location value is filled twice, first to give
          ' the button's size and then its position, so each fill must come right before the call
          ' that reads it.
-         GoodsReceiptHolder.Evaluate(location, ResourceReader.ReadInt32(84792), ResourceReader.ReadInt32(84796))
-         SalesHolder.Apply(btnSelect, PointToSizeConverter.Evaluate(location))
-         GoodsReceiptHolder.Evaluate(location, ResourceReader.ReadInt32(84800), ResourceReader.ReadInt32(84804))
+         PointSetter.Invoke(location, ResourceReader.ReadInt32(84792), ResourceReader.ReadInt32(84796))
+         ControlSizeSetter.Invoke(btnSelect, PointToSizeConverter.Evaluate(location))
+         PointSetter.Invoke(location, ResourceReader.ReadInt32(84800), ResourceReader.ReadInt32(84804))
          ControlLocationSetter.Invoke(btnSelect, location)
       ElseIf SlotHolder106.Evaluate(caption, StringTable2.GetString(24949), ResourceReader.ReadInt32(84808) <> 0) = ResourceReader.ReadInt32(84812) Then
          FormNameSetter.Apply(Me, StringTable2.GetString(179396))
@@ -49,7 +49,7 @@ Partial Public Class frmManageDetail
 
       ' The search box is emptied before the first grid load and before the buttons are put into
       ' their starting state.
-      FernHolder.Apply(Me)
+      WindowFontApplier.Apply(Me)
       SlotHolder075.Apply(txtSearch, "")
       LoadDetailGrid(ResourceReader.ReadInt32(84824) <> 0)
       SetControlsEnabled(ResourceReader.ReadInt32(84828) <> 0)
@@ -63,25 +63,25 @@ Partial Public Class frmManageDetail
       LedgerPosting.Apply(grid, ResourceReader.ReadInt32(84832) <> 0)
       AllowUserToDeleteRowsSetter.Invoke(grid, ResourceReader.ReadInt32(84836) <> 0)
       AllowUserToResizeRowsSetter.Invoke(grid, ResourceReader.ReadInt32(84840) <> 0)
-      YellowthroatHolder.Apply(grid, ResourceReader.ReadInt32(84844) <> 0)
+      ColumnReorderFlagSetter.Invoke(grid, ResourceReader.ReadInt32(84844) <> 0)
       DataGridViewMultiSelectSetter.Invoke(grid, ResourceReader.ReadInt32(84848) <> 0)
       GridSelectionModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(84852), DataGridViewSelectionMode))
-      DrumHolder.Apply(grid, ResourceReader.ReadInt32(84856) <> 0)
+      GridReadOnlySetter.Apply(grid, ResourceReader.ReadInt32(84856) <> 0)
       GridFontSetter.Invoke(grid, SharedHolder015.Evaluate(StringTable2.GetString(538), ResourceReader.ReadSingle(84860)))
-      AgingHolder.Apply(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(84864))
+      RowHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(84864))
       RowMinimumHeightSetter.Invoke(RowTemplateReader.Invoke(grid), ResourceReader.ReadInt32(84868))
       ColumnHeadersHeightSetter.Invoke(grid, ResourceReader.ReadInt32(84872))
-      SummaryPanel.Apply(ShipmentHolder.Apply(grid), MapleHolder.Evaluate())
+      SummaryPanel.Apply(RowHeadersCellStyleGetter.Invoke(grid), RowHeaderSelectionColorGetter.Evaluate())
       RowHeadersVisibleSetter.Invoke(grid, ResourceReader.ReadInt32(84876) <> 0)
       AutoSizeColumnsModeSetter.Invoke(dgvDetailVoucher, CType(ResourceReader.ReadInt32(84880), DataGridViewAutoSizeColumnsMode))
 
       Dim cellStyle As DataGridViewCellStyle = ShiftReports.Apply(grid)
       SummaryPanel.Apply(cellStyle, HighlightColorGetter.Create())
       ShippingRates.Apply(cellStyle, WhiteColorGetter.Invoke())
-      OnyxHolder.Apply(cellStyle, StyledFontFactory.Evaluate(FontGetter.Apply(dgvDetailVoucher), CType(ResourceReader.ReadInt32(84884), System.Drawing.FontStyle)))
+      CellStyleFontSetter.Invoke(cellStyle, StyledFontFactory.Evaluate(FontGetter.Apply(dgvDetailVoucher), CType(ResourceReader.ReadInt32(84884), System.Drawing.FontStyle)))
       cellStyle = CellStyleHolder.CellStyle
 
-      IbexHolder.Apply(grid, CType(ResourceReader.ReadInt32(84888), DataGridViewColumnHeadersHeightSizeMode))
+      ColumnHeadersHeightSizeModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(84888), DataGridViewColumnHeadersHeightSizeMode))
       grid = SharedDataGridViewHolder.Value
 
    End Sub

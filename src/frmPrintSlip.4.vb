@@ -13,7 +13,7 @@ Partial Public Class frmPrintSlip
         Dim dtbQuiet, dtbStandard As DataTable
         ' The call below runs only when this comparison holds. bFlag is reused for the quiet-mode
         ' test further down, so this result is not kept past the next line.
-        Dim bFlag As Boolean = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(86656)
+        Dim bFlag As Boolean = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(86656)
         If bFlag Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         ' SqlText, Adapter and DataSet are shared DatabaseModule fields, and this method
         ' overwrites them. Anything else that relies on them sees this query's state from here on.
@@ -39,7 +39,7 @@ Partial Public Class frmPrintSlip
             ' The quiet table is chosen by the index read at 86660, and the standard branch uses
             ' 86844. The row arguments then run in steps of 4, from 86664 to 86840 here and from
             ' 86848 to 87048 in the standard branch, so the two branches never share a row entry.
-            dtbQuiet = WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(86660))
+            dtbQuiet = TableAtIndexGetter.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(86660))
             ' Every setting follows the same chain: pick a row of the table, read the named
             ' column, then pass it through SelfHolder134. The column key for a given slot is the
             ' same string entry in both branches, and only the row argument differs.
@@ -58,12 +58,12 @@ Partial Public Class frmPrintSlip
             ' 17, 18 and 46 go through this path. An exception here stops the load partway, so the
             ' slots assigned earlier hold new values while the later ones keep their previous
             ' values.
-            RecordStore.Product.SlipSetting16 = CByte(WholeNumberRounder.Execute(RowanHolder.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86700)), StringTable2.GetString(54548))))))
-            RecordStore.Product.SlipSetting17 = CByte(WholeNumberRounder.Execute(RowanHolder.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86704)), StringTable2.GetString(54569))))))
+            RecordStore.Product.SlipSetting16 = CByte(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86700)), StringTable2.GetString(54548))))))
+            RecordStore.Product.SlipSetting17 = CByte(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86704)), StringTable2.GetString(54569))))))
             ' Slots 39 to 45 and 47 to 49 go through SelfHolder042, and 21 to 26, 31 to 34 and 50
             ' go through TextToBooleanConverter. Each slot uses the same wrapper in both branches, and that
             ' pairing must be kept when either branch changes.
-            RecordStore.Product.SlipSetting18 = CByte(WholeNumberRounder.Execute(RowanHolder.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86708)), StringTable2.GetString(54598))))))
+            RecordStore.Product.SlipSetting18 = CByte(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86708)), StringTable2.GetString(54598))))))
             RecordStore.Product.SlipSetting19 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86712)), StringTable2.GetString(54623)))
             RecordStore.Product.SlipSetting20 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86716)), StringTable2.GetString(54650)))
             RecordStore.Product.SlipSetting21 = TextToBooleanConverter.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86720)), StringTable2.GetString(54775))))
@@ -91,7 +91,7 @@ Partial Public Class frmPrintSlip
             RecordStore.Product.SlipSetting43 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86808)), StringTable2.GetString(55203))))
             RecordStore.Product.SlipSetting44 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86812)), StringTable2.GetString(55218))))
             RecordStore.Product.SlipSetting45 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86816)), StringTable2.GetString(55237))))
-            RecordStore.Product.SlipSetting46 = CByte(WholeNumberRounder.Execute(RowanHolder.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86820)), StringTable2.GetString(27538))))))
+            RecordStore.Product.SlipSetting46 = CByte(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86820)), StringTable2.GetString(27538))))))
             RecordStore.Product.SlipSetting47 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86824)), StringTable2.GetString(14220))))
             RecordStore.Product.SlipSetting48 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86828)), StringTable2.GetString(55256))))
             RecordStore.Product.SlipSetting49 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbQuiet), ResourceReader.ReadInt32(86832)), StringTable2.GetString(55275))))
@@ -104,7 +104,7 @@ Partial Public Class frmPrintSlip
         Else
             ' The standard branch fills slots 01 to 06 from table columns instead of fixed
             ' strings. Slots 01 and 02 use column keys that appear only in this branch.
-            dtbStandard = WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(86844))
+            dtbStandard = TableAtIndexGetter.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(86844))
             ' Slots 01 and 02 come first here, and 03 to 06 are filled near the end. Each
             ' assignment stands alone, so the order matters only for which slots are already
             ' updated if an exception stops the load.
@@ -119,9 +119,9 @@ Partial Public Class frmPrintSlip
             RecordStore.Product.SlipSetting13 = ByteParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86880)), StringTable2.GetString(53419))))
             RecordStore.Product.SlipSetting14 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86884)), StringTable2.GetString(53371)))
             RecordStore.Product.SlipSetting15 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86888)), StringTable2.GetString(10821)))
-            RecordStore.Product.SlipSetting16 = CByte(WholeNumberRounder.Execute(RowanHolder.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86892)), StringTable2.GetString(54548))))))
-            RecordStore.Product.SlipSetting17 = CByte(WholeNumberRounder.Execute(RowanHolder.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86896)), StringTable2.GetString(54569))))))
-            RecordStore.Product.SlipSetting18 = CByte(WholeNumberRounder.Execute(RowanHolder.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86900)), StringTable2.GetString(54598))))))
+            RecordStore.Product.SlipSetting16 = CByte(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86892)), StringTable2.GetString(54548))))))
+            RecordStore.Product.SlipSetting17 = CByte(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86896)), StringTable2.GetString(54569))))))
+            RecordStore.Product.SlipSetting18 = CByte(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86900)), StringTable2.GetString(54598))))))
             RecordStore.Product.SlipSetting19 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86904)), StringTable2.GetString(54623)))
             RecordStore.Product.SlipSetting20 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86908)), StringTable2.GetString(54650)))
             RecordStore.Product.SlipSetting21 = TextToBooleanConverter.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(86912)), StringTable2.GetString(54775))))
@@ -149,7 +149,7 @@ Partial Public Class frmPrintSlip
             RecordStore.Product.SlipSetting43 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87000)), StringTable2.GetString(55203))))
             RecordStore.Product.SlipSetting44 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87004)), StringTable2.GetString(55218))))
             RecordStore.Product.SlipSetting45 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87008)), StringTable2.GetString(55237))))
-            RecordStore.Product.SlipSetting46 = CByte(WholeNumberRounder.Execute(RowanHolder.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87012)), StringTable2.GetString(27538))))))
+            RecordStore.Product.SlipSetting46 = CByte(WholeNumberRounder.Execute(LeadingNumberParser.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87012)), StringTable2.GetString(27538))))))
             RecordStore.Product.SlipSetting47 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87016)), StringTable2.GetString(14220))))
             RecordStore.Product.SlipSetting48 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87020)), StringTable2.GetString(55256))))
             RecordStore.Product.SlipSetting49 = SelfHolder042.InvokeStatic(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtbStandard), ResourceReader.ReadInt32(87024)), StringTable2.GetString(55275))))

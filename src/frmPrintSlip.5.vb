@@ -10,8 +10,8 @@ Partial Public Class frmPrintSlip
     ''' </summary>
     Private Sub BuildSlipReport()
         Dim defaultsTable, slipTable As DataTable
-        Dim condition As Boolean = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(87052)
-        ' ConnectionOpener runs only when the value read through YewHolder equals the stored number. It
+        Dim condition As Boolean = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(87052)
+        ' ConnectionOpener runs only when the value read through ConnectionStateReader equals the stored number. It
         ' runs before the query below is built on the same connection.
         If condition Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         DatabaseModule.SqlText = StringTable2.GetString(195474)
@@ -32,7 +32,7 @@ Partial Public Class frmPrintSlip
             ' Quiet mode takes its table from the DataSet by a different stored index than the
             ' slip branch does. The field names for settings 03 to 11, 16 and 17 match the slip
             ' branch, so renaming one means changing both.
-            defaultsTable = WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(87056))
+            defaultsTable = TableAtIndexGetter.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(87056))
             ' Each setting here uses its own stored number and a field name. A missing entry would
             ' fail on that setting's line, after the settings above it are already set.
             RecordStore.Defaults.SlipSetting03 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87060)), StringTable2.GetString(53461)))
@@ -51,7 +51,7 @@ Partial Public Class frmPrintSlip
             RecordStore.Defaults.SlipSetting17 = TextToIntegerConverter.Invoke(SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(defaultsTable), ResourceReader.ReadInt32(87100)), StringTable2.GetString(195386))))
             defaultsTable = DataTableHolder.Value
         Else
-            slipTable = WarehouseHolder.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(87104))
+            slipTable = TableAtIndexGetter.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(87104))
             RecordStore.Defaults.SlipSetting01 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87108)), StringTable2.GetString(53396)))
             RecordStore.Defaults.SlipSetting02 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87112)), StringTable2.GetString(53434)))
             RecordStore.Defaults.SlipSetting03 = SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(slipTable), ResourceReader.ReadInt32(87116)), StringTable2.GetString(53461)))

@@ -13,11 +13,11 @@ Partial Public Class frmProduct
             queryParts(ResourceReader.ReadInt32(90764)) = StringTable2.GetString(129428)
             queryParts(ResourceReader.ReadInt32(90768)) = SlotHolder009.Execute(_productId)
             queryParts(ResourceReader.ReadInt32(90772)) = StringTable2.GetString(22676)
-            queryParts(ResourceReader.ReadInt32(90776)) = PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtProductCode)), StringTable2.GetString(232), "")
+            queryParts(ResourceReader.ReadInt32(90776)) = TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtProductCode)), StringTable2.GetString(232), "")
             queryParts(ResourceReader.ReadInt32(90780)) = StringTable2.GetString(22676)
-            queryParts(ResourceReader.ReadInt32(90784)) = PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtProductName)), StringTable2.GetString(232), "")
+            queryParts(ResourceReader.ReadInt32(90784)) = TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtProductName)), StringTable2.GetString(232), "")
             queryParts(ResourceReader.ReadInt32(90788)) = StringTable2.GetString(22676)
-            queryParts(ResourceReader.ReadInt32(90792)) = PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtShortName)), StringTable2.GetString(232), "")
+            queryParts(ResourceReader.ReadInt32(90792)) = TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtShortName)), StringTable2.GetString(232), "")
             queryParts(ResourceReader.ReadInt32(90796)) = StringTable2.GetString(22676)
             queryParts(ResourceReader.ReadInt32(90800)) = StaffRoster.Execute(DoubleConverter.Execute(Holder045.Invoke(txtPurchaseRate)))
             queryParts(ResourceReader.ReadInt32(90804)) = StringTable2.GetString(22676)
@@ -29,11 +29,11 @@ Partial Public Class frmProduct
             queryParts(ResourceReader.ReadInt32(90828)) = StringTable2.GetString(22676)
             queryParts(ResourceReader.ReadInt32(90832)) = SelfHolder007.Execute(TabController.Invoke(_comboBoxData, cmbUnit, StringTable2.GetString(200395), StringTable2.GetString(183478), StringTable2.GetString(183451)))
             queryParts(ResourceReader.ReadInt32(90836)) = StringTable2.GetString(201173)
-            queryParts(ResourceReader.ReadInt32(90840)) = DateFormatter.Invoke(WalnutHolder.Execute(), StringTable2.GetString(22572))
+            queryParts(ResourceReader.ReadInt32(90840)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             queryParts(ResourceReader.ReadInt32(90844)) = StringTable2.GetString(22676)
             queryParts(ResourceReader.ReadInt32(90848)) = SelfHolder007.Execute(RecordStore.Flags.Active)
             queryParts(ResourceReader.ReadInt32(90852)) = StringTable2.GetString(22676)
-            queryParts(ResourceReader.ReadInt32(90856)) = DateFormatter.Invoke(WalnutHolder.Execute(), StringTable2.GetString(22572))
+            queryParts(ResourceReader.ReadInt32(90856)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             queryParts(ResourceReader.ReadInt32(90860)) = StringTable2.GetString(22544)
             queryParts(ResourceReader.ReadInt32(90864)) = SelfHolder007.Execute(RecordStore.Flags.Active)
             queryParts(ResourceReader.ReadInt32(90868)) = StringTable2.GetString(21394)
@@ -43,11 +43,11 @@ Partial Public Class frmProduct
             queryParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(90872))
 
             queryParts(ResourceReader.ReadInt32(90876)) = StringTable2.GetString(201188)
-            queryParts(ResourceReader.ReadInt32(90880)) = PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtProductCode)), StringTable2.GetString(232), "")
+            queryParts(ResourceReader.ReadInt32(90880)) = TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtProductCode)), StringTable2.GetString(232), "")
             queryParts(ResourceReader.ReadInt32(90884)) = StringTable2.GetString(201263)
-            queryParts(ResourceReader.ReadInt32(90888)) = PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtProductName)), StringTable2.GetString(232), "")
+            queryParts(ResourceReader.ReadInt32(90888)) = TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtProductName)), StringTable2.GetString(232), "")
             queryParts(ResourceReader.ReadInt32(90892)) = StringTable2.GetString(201302)
-            queryParts(ResourceReader.ReadInt32(90896)) = PolicyHolder.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtShortName)), StringTable2.GetString(232), "")
+            queryParts(ResourceReader.ReadInt32(90896)) = TextReplacer.Invoke(SelfHolder042.Execute(Holder045.Invoke(txtShortName)), StringTable2.GetString(232), "")
             queryParts(ResourceReader.ReadInt32(90900)) = StringTable2.GetString(201341)
             queryParts(ResourceReader.ReadInt32(90904)) = StaffRoster.Execute(DoubleConverter.Execute(Holder045.Invoke(txtPurchaseRate)))
             queryParts(ResourceReader.ReadInt32(90908)) = StringTable2.GetString(201376)
@@ -59,7 +59,7 @@ Partial Public Class frmProduct
             queryParts(ResourceReader.ReadInt32(90932)) = StringTable2.GetString(201509)
             queryParts(ResourceReader.ReadInt32(90936)) = SelfHolder007.Execute(TabController.Invoke(_comboBoxData, cmbUnit, StringTable2.GetString(200395), StringTable2.GetString(183478), StringTable2.GetString(183451)))
             queryParts(ResourceReader.ReadInt32(90940)) = StringTable2.GetString(201548)
-            queryParts(ResourceReader.ReadInt32(90944)) = DateFormatter.Invoke(WalnutHolder.Execute(), StringTable2.GetString(22572))
+            queryParts(ResourceReader.ReadInt32(90944)) = DateFormatter.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572))
             queryParts(ResourceReader.ReadInt32(90948)) = StringTable2.GetString(61368)
             queryParts(ResourceReader.ReadInt32(90952)) = SelfHolder007.Execute(RecordStore.Flags.Active)
             queryParts(ResourceReader.ReadInt32(90956)) = StringTable2.GetString(24358)
@@ -69,8 +69,8 @@ Partial Public Class frmProduct
             DatabaseModule.SqlText = SharedHolder031.Execute(queryParts)
         End If
 
-        If ZincHolder.Invoke(_database, DatabaseModule.SqlText) Then
-            MeterHolder.Invoke(ReportContext.ActiveDocument.SavedMessage)
+        If SqlStatementRunner.Invoke(_database, DatabaseModule.SqlText) Then
+            ModalDialogShower.Invoke(ReportContext.ActiveDocument.SavedMessage)
         End If
 
         GridBinder.Invoke(grdProduct, LoadProductTable(ResourceReader.ReadInt32(90968) <> 0, _productId))

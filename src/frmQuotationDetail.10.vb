@@ -15,7 +15,7 @@ Partial Public Class frmQuotationDetail
         Dim firstCheck, secondCheck As Boolean
         ' Case numbers are offsets from a base column read at run time, so moving a column changes
         ' which branch runs. Offset 0, and any offset outside 1 to 5, leave the row untouched.
-        Select Case LineItemHolder.Invoke(e) - ResourceReader.ReadInt32(100636)
+        Select Case CellEventColumnIndexReader.Invoke(e) - ResourceReader.ReadInt32(100636)
             Case 0
             Case 1, 2
                 ' If either of the two cell checks holds, two cells of the edited row are reset to
@@ -53,7 +53,7 @@ Partial Public Class frmQuotationDetail
                 Call CalculateTotals()
             Case 3
                 ' This column changes only a cell of its own row and does not refresh the totals.
-                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100744)), PolicyHolder.Invoke(SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100748)))), StringTable2.GetString(232), ""))
+                CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100744)), TextReplacer.Invoke(SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100748)))), StringTable2.GetString(232), ""))
             Case 4
                 rowAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100752))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdQuotationDetail), CellEventRowIndexReader.Invoke(e))), ResourceReader.ReadInt32(100756)))))
                 ' A cell is reset only when a row cell and rowAmount pass this check. The line
@@ -77,20 +77,20 @@ Partial Public Class frmQuotationDetail
     ''' 0, 1 and 6 do nothing.
     ''' </summary>
     Private Sub HandleGridCellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvData.CellContentClick
-        Select Case LineItemHolder.Invoke(e) - ResourceReader.ReadInt32(100808)
+        Select Case CellEventColumnIndexReader.Invoke(e) - ResourceReader.ReadInt32(100808)
             Case 0
                 ' Both the save and the code check take a value looked up in the grid by the
                 ' clicked column index.
-                Me.ConfirmAndSaveQuotation(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(EquipmentHolder.Invoke(grdQuotationDetail), LineItemHolder.Invoke(e))))
+                Me.ConfirmAndSaveQuotation(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(GridColumnsGetter.Invoke(grdQuotationDetail), CellEventColumnIndexReader.Invoke(e))))
             Case 1
-                Me.ValidateCode(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(EquipmentHolder.Invoke(grdQuotationDetail), LineItemHolder.Invoke(e))))
+                Me.ValidateCode(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(GridColumnsGetter.Invoke(grdQuotationDetail), CellEventColumnIndexReader.Invoke(e))))
                 Holder043.Invoke(txtItemCode)
             Case 6
                 ' The caption is set before the report call, so it is in place by the time the
                 ' report opens.
                 DatabaseModule.Caption = StringTable2.GetString(75262)
                 ReportContext.ActiveDocument.Instance = My.Forms.frmManageDetail
-                MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
+                ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         End Select
     End Sub
 #End Region

@@ -5,7 +5,7 @@ Partial Public Class frmQuotationDetail
 
     Private Sub ValidateCode(ByVal code As String)
         If SlotHolder106.Run(code, StringTable2.GetString(9452), ResourceReader.ReadInt32(100812) <> 0) = ResourceReader.ReadInt32(100816) Then
-            LedgerEntryHolder.Invoke(Holder41.Invoke(ctrlCodeDetail), CurrentRowReader.Invoke(ctrlCodeDetail))
+            GridRowRemover.Invoke(Holder41.Invoke(ctrlCodeDetail), CurrentRowReader.Invoke(ctrlCodeDetail))
             ' Totals are recalculated only after the code detail is applied, so they include it.
             CalculateTotals()
         End If
@@ -21,11 +21,11 @@ Partial Public Class frmQuotationDetail
         End If
         If h <> 0 Then
             LoadQuotationDetail()
-            DepositHolder.Invoke(txtSelection, ResourceReader.ReadInt32(100828) <> 0)
+            EnabledFlagSetter.Invoke(txtSelection, ResourceReader.ReadInt32(100828) <> 0)
         Else
             ' The text is emptied before the field's state changes, so no old value stays behind.
             SlotHolder075.Invoke(txtSelection, "")
-            DepositHolder.Invoke(txtSelection, ResourceReader.ReadInt32(100832) <> 0)
+            EnabledFlagSetter.Invoke(txtSelection, ResourceReader.ReadInt32(100832) <> 0)
         End If
         Dim b As Boolean = Holder043.Invoke(txtSelection)
     End Sub
@@ -36,7 +36,7 @@ Partial Public Class frmQuotationDetail
         DatabaseModule.UserName = ""
         AppFlags.IsAddRequest = ResourceReader.ReadInt32(100836) <> 0
         Dim m_frmCustomer As frmCustomer = CustomerWindowFactory.Invoke()
-        Dim result As DialogResult = MeterHolder.Invoke(m_frmCustomer)
+        Dim result As DialogResult = ModalDialogShower.Invoke(m_frmCustomer)
         If (EmptyStringCheck.Run(DatabaseModule.UserName) > ResourceReader.ReadInt32(100840)) Or (If(SlotHolder106.Run(SelfHolder042.Run(DatabaseModule.UserName), "", ResourceReader.ReadInt32(100844) <> 0) = ResourceReader.ReadInt32(100848), 1, 0) = ResourceReader.ReadInt32(100852)) Then
             PopulateQuotationDetail(DatabaseModule.UserName)
         End If

@@ -36,15 +36,15 @@ Partial Public Class frmQuotationDetail
 
         Try
 
-            DatabaseModule.Command = PlanHolder.Execute()
+            DatabaseModule.Command = OleDbCommandFactory.Invoke()
             Dim aryParts As String()
 
-            If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(100856) Then
+            If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(100856) Then
                 ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
 
             CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
-            StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
+            CommandTextSetter.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
             oData = CommandReaderExecutor.Invoke(DatabaseModule.Command)
 
             ' Each matching row writes the same fields again, so if the code matches more than one
@@ -96,12 +96,12 @@ Partial Public Class frmQuotationDetail
 
                 ' Only when this test on the lookup value's column passes is txtAddress written;
                 ' otherwise this row leaves the address field as it was before the loop.
-                If If(RowanHolder.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14184)))) = ResourceReader.ReadDouble(100936), 1, 0) = ResourceReader.ReadInt32(100944) Then
+                If If(LeadingNumberParser.Invoke(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14184)))) = ResourceReader.ReadDouble(100936), 1, 0) = ResourceReader.ReadInt32(100944) Then
                     If If(TextToBooleanConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(53558)))), 1, 0) = ResourceReader.ReadInt32(100948) Then
                         ' This test picks the separator set. Here sPart1 is followed by text 69574
                         ' before sPart2 and by 69581 before sPart3, while the Else branch uses
                         ' 69591 after sPart1. Whenever sPart4 appears, text 69588 comes before it.
-                        If If(RowanHolder.Execute(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(87840)))) = ResourceReader.ReadDouble(100952), 1, 0) = ResourceReader.ReadInt32(100960) Then
+                        If If(LeadingNumberParser.Invoke(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(87840)))) = ResourceReader.ReadDouble(100952), 1, 0) = ResourceReader.ReadInt32(100960) Then
                             ' The two checks on sPart2 and sPart3 give four cases. Both pass gives
                             ' parts 1, 2, 3 and 4; only the sPart2 check gives 1, 2 and 4; only
                             ' the sPart3 check gives 1, 3 and 4; neither gives sPart1 alone, so
@@ -194,7 +194,7 @@ Partial Public Class frmQuotationDetail
             ' The exception is handled here and not rethrown; fields already written from earlier
             ' rows, or earlier in the current row, keep their values.
             NavigationBar.Execute(exp)
-            Dim dlgResult As DialogResult = CashDrawerLog.Execute(ConsignmentHolder.Invoke(exp))
+            Dim dlgResult As DialogResult = CashDrawerLog.Execute(ExceptionMessageReader.Invoke(exp))
             FilterPanel.Execute()
         Finally
             If oData IsNot Nothing Then

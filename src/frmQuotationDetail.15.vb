@@ -27,7 +27,7 @@ Partial Public Class frmQuotationDetail
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dt), ResourceReader.ReadInt32(101752)), ResourceReader.ReadInt32(101756))) Then strCodeEtat = StringTable2.GetString(3428)
         strContact = ""
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dt), ResourceReader.ReadInt32(101760)), ResourceReader.ReadInt32(101764))) Then
-            dmonth = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(101768)))
+            dmonth = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(101768)))
             If dmonth < ResourceReader.ReadInt32(101772) Then dmonth = dmonth + ResourceReader.ReadInt32(101776)
             strContact = Formatter.Invoke(SelfHolder007.Invoke(dmonth), ResourceReader.ReadInt32(101780))
         End If
@@ -35,9 +35,9 @@ Partial Public Class frmQuotationDetail
         qualite = CByte(ValueToDoubleConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dt), ResourceReader.ReadInt32(101784)), ResourceReader.ReadInt32(101788)))))
         hasContact = TextToBooleanConverter.Invoke(SelfHolder134.Execute(RowItemReader.Invoke(RowAccessor.Execute(CommentHolder.Execute(dt), ResourceReader.ReadInt32(101792)), ResourceReader.ReadInt32(101796))))
         If hasContact Then
-            dmonth2 = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(WalnutHolder.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(101800)))
+            dmonth2 = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(101800)))
             If dmonth2 < ResourceReader.ReadInt32(101804) Then dmonth2 = dmonth2 + ResourceReader.ReadInt32(101808)
-            strDate = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(WalnutHolder.Invoke()), ResourceReader.ReadInt32(101812))
+            strDate = QrCodeHolder.Invoke(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), ResourceReader.ReadInt32(101812))
             strDate = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), strDate), ResourceReader.ReadInt32(101816))
             ' The same array is reused: first for the query pieces, then for the comment text.
             tabIns = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(101820))

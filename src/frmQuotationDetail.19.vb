@@ -19,15 +19,15 @@ Partial Public Class frmQuotationDetail
             Support.SlotHolder075.Invoke(txtField5, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField5)), Support.StringTable2.GetString(10638)))
             ' A flag is true when the stored Int32 at its offset is any nonzero value. Every
             ' control and every setter has its own offset, four bytes apart.
-            Support.DepositHolder.Invoke(txtField1, Support.ResourceReader.ReadInt32(103636) <> 0)
-            Support.DepositHolder.Invoke(txtField2, Support.ResourceReader.ReadInt32(103640) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField1, Support.ResourceReader.ReadInt32(103636) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField2, Support.ResourceReader.ReadInt32(103640) <> 0)
             ' The extra controls get flags here but are never reformatted, because they carry
             ' no amount text.
-            Support.DepositHolder.Invoke(ctlExtra1, Support.ResourceReader.ReadInt32(103644) <> 0)
-            Support.DepositHolder.Invoke(txtField3, Support.ResourceReader.ReadInt32(103648) <> 0)
-            Support.DepositHolder.Invoke(ctlExtra2, Support.ResourceReader.ReadInt32(103652) <> 0)
-            Support.DepositHolder.Invoke(txtField4, Support.ResourceReader.ReadInt32(103656) <> 0)
-            Support.DepositHolder.Invoke(txtField5, Support.ResourceReader.ReadInt32(103660) <> 0)
+            Support.EnabledFlagSetter.Invoke(ctlExtra1, Support.ResourceReader.ReadInt32(103644) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField3, Support.ResourceReader.ReadInt32(103648) <> 0)
+            Support.EnabledFlagSetter.Invoke(ctlExtra2, Support.ResourceReader.ReadInt32(103652) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField4, Support.ResourceReader.ReadInt32(103656) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField5, Support.ResourceReader.ReadInt32(103660) <> 0)
             Support.BackColorSetter.Invoke(txtField1, Support.WhiteColorGetter.Invoke())
             Support.BackColorSetter.Invoke(txtField2, Support.WhiteColorGetter.Invoke())
             Support.BackColorSetter.Invoke(txtField3, Support.WhiteColorGetter.Invoke())
@@ -44,9 +44,9 @@ Partial Public Class frmQuotationDetail
             ' The three columns are looked up by name through entries 9027, 18436 and 18595.
             ' Each one gets its own flag, so their states can differ from one another and from
             ' the text fields.
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103692) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103696) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103700) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103692) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103696) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103700) <> 0)
             grid = Support.DataGridViewXHolder.Grid
             ' Only the ticked branch ends with this call on the first field. Totals are not
             ' recalculated in this branch.
@@ -59,18 +59,18 @@ Partial Public Class frmQuotationDetail
             Support.SlotHolder075.Invoke(txtField3, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField3)), Support.StringTable2.GetString(9062)))
             Support.SlotHolder075.Invoke(txtField4, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField4)), Support.StringTable2.GetString(9062)))
             Support.SlotHolder075.Invoke(txtField5, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField5)), Support.StringTable2.GetString(9062)))
-            Support.DepositHolder.Invoke(txtField1, Support.ResourceReader.ReadInt32(103704) <> 0)
-            Support.DepositHolder.Invoke(txtField2, Support.ResourceReader.ReadInt32(103708) <> 0)
-            Support.DepositHolder.Invoke(ctlExtra1, Support.ResourceReader.ReadInt32(103712) <> 0)
-            Support.DepositHolder.Invoke(txtField3, Support.ResourceReader.ReadInt32(103716) <> 0)
-            Support.DepositHolder.Invoke(ctlExtra2, Support.ResourceReader.ReadInt32(103720) <> 0)
-            Support.DepositHolder.Invoke(txtField4, Support.ResourceReader.ReadInt32(103724) <> 0)
-            Support.DepositHolder.Invoke(txtField5, Support.ResourceReader.ReadInt32(103728) <> 0)
-            Support.BackColorSetter.Invoke(txtField1, Support.ParcelHolder.Run())
-            Support.BackColorSetter.Invoke(txtField2, Support.ParcelHolder.Run())
-            Support.BackColorSetter.Invoke(txtField3, Support.ParcelHolder.Run())
-            Support.BackColorSetter.Invoke(txtField4, Support.ParcelHolder.Run())
-            Support.BackColorSetter.Invoke(txtField5, Support.ParcelHolder.Run())
+            Support.EnabledFlagSetter.Invoke(txtField1, Support.ResourceReader.ReadInt32(103704) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField2, Support.ResourceReader.ReadInt32(103708) <> 0)
+            Support.EnabledFlagSetter.Invoke(ctlExtra1, Support.ResourceReader.ReadInt32(103712) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField3, Support.ResourceReader.ReadInt32(103716) <> 0)
+            Support.EnabledFlagSetter.Invoke(ctlExtra2, Support.ResourceReader.ReadInt32(103720) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField4, Support.ResourceReader.ReadInt32(103724) <> 0)
+            Support.EnabledFlagSetter.Invoke(txtField5, Support.ResourceReader.ReadInt32(103728) <> 0)
+            Support.BackColorSetter.Invoke(txtField1, Support.ReadOnlyBackColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtField2, Support.ReadOnlyBackColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtField3, Support.ReadOnlyBackColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtField4, Support.ReadOnlyBackColorGetter.Invoke())
+            Support.BackColorSetter.Invoke(txtField5, Support.ReadOnlyBackColorGetter.Invoke())
             Support.EditableFlagSetter.Invoke(txtField1, Support.ResourceReader.ReadInt32(103732) <> 0)
             Support.EditableFlagSetter.Invoke(txtField2, Support.ResourceReader.ReadInt32(103736) <> 0)
             Support.EditableFlagSetter.Invoke(ctlExtra1, Support.ResourceReader.ReadInt32(103740) <> 0)
@@ -79,9 +79,9 @@ Partial Public Class frmQuotationDetail
             Support.EditableFlagSetter.Invoke(txtField4, Support.ResourceReader.ReadInt32(103752) <> 0)
             Support.EditableFlagSetter.Invoke(txtField5, Support.ResourceReader.ReadInt32(103756) <> 0)
             Dim grid As DataGridViewX = dgvItemList
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103760) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103764) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.EquipmentHolder.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103768) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103760) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103764) <> 0)
+            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103768) <> 0)
             grid = Support.DataGridViewXHolder.Grid
             ' Totals are recalculated last, so they read the amounts only after this branch
             ' has reformatted them.

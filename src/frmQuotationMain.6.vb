@@ -31,12 +31,12 @@ Partial Public Class frmQuotationMain
         Catch ex As Exception
             ' The exception text is joined to a fixed message and shown to the user. The handler
             ' does not rethrow, so the event ends normally.
-            Dim result As System.Windows.Forms.DialogResult = RoomHolder.InvokeShared(DayHolder.InvokeShared(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
+            Dim result As System.Windows.Forms.DialogResult = MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
         End Try
     End Sub
 
     Private Sub OnLoadQuotation(sender As Object, e As EventArgs) Handles QuotationGridView.DoubleClick
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(resultGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
+        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(resultGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
         Try
             ' The value read from resultGridView is kept in _cachedTotal, and the checks that
             ' follow decide whether the detail opens.
@@ -48,7 +48,7 @@ Partial Public Class frmQuotationMain
             End If
             ' The view check from the top of the handler is made again after the value has been
             ' read.
-            If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(PortalHolder.Invoke(resultGrid))) = ConstantTable.ReadInt32(106604) Then
+            If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(resultGrid))) = ConstantTable.ReadInt32(106604) Then
                 Exit Sub
             End If
             ' If ShowQuotationDetail throws, the Catch sets these three flags to the values used
@@ -64,7 +64,7 @@ Partial Public Class frmQuotationMain
             DatabaseModule.IsDataLoaded = ConstantTable.ReadInt32(106620) <> 0
             DatabaseModule.IsRowChanged = ConstantTable.ReadInt32(106624) <> 0
             AppFlags.IsLoading = ConstantTable.ReadInt32(106628) <> 0
-            Dim result As System.Windows.Forms.DialogResult = RoomHolder.InvokeShared(DayHolder.InvokeShared(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
+            Dim result As System.Windows.Forms.DialogResult = MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
         End Try
     End Sub
 
@@ -74,7 +74,7 @@ Partial Public Class frmQuotationMain
             LoginValidator.Invoke(e, ConstantTable.ReadInt32(106648) <> 0)
             ' The search text goes through three substitutions with an empty string before the
             ' list is rebuilt from it.
-            SlotHolder075.Invoke(searchTextEdit, PolicyHolder.Invoke(PolicyHolder.Invoke(FiscalYearHolder.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit)), StringTable2.GetString(232), "", ConstantTable.ReadInt32(106652), ConstantTable.ReadInt32(106656), CType(ConstantTable.ReadInt32(106660), CompareMethod)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
+            SlotHolder075.Invoke(searchTextEdit, TextReplacer.Invoke(TextReplacer.Invoke(FiscalYearHolder.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit)), StringTable2.GetString(232), "", ConstantTable.ReadInt32(106652), ConstantTable.ReadInt32(106656), CType(ConstantTable.ReadInt32(106660), CompareMethod)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
             Try
                 If If(BoolConverter.Invoke(itemWiseCheck), 1, 0) = ConstantTable.ReadInt32(106664) Then
                     GridBinder.Invoke(resultGrid, BuildItemTable(ConstantTable.ReadInt32(106668) <> 0, ConstantTable.ReadInt32(106672)))
@@ -86,7 +86,7 @@ Partial Public Class frmQuotationMain
                     WindowRefresher.Invoke(Me)
                 End If
             Catch ex As Exception
-                Dim result As System.Windows.Forms.DialogResult = RoomHolder.InvokeShared(DayHolder.InvokeShared(StringTable2.GetString(31870), ConsignmentHolder.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106684), MessageBoxButtons), CType(ConstantTable.ReadInt32(106688), MessageBoxIcon))
+                Dim result As System.Windows.Forms.DialogResult = MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106684), MessageBoxButtons), CType(ConstantTable.ReadInt32(106688), MessageBoxIcon))
             End Try
         End If
     End Sub
@@ -112,7 +112,7 @@ Partial Public Class frmQuotationMain
 
     Private Sub OnConfigureGroupSummary(sender As Object, e As EventArgs) Handles btnItemGroupDateQuotation.Click
         ReportContext.ActiveDocument.Instance = My.Forms.frmCalendar
-        Dim result As System.Windows.Forms.DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
+        Dim result As System.Windows.Forms.DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         Dim summaryItem As GridGroupSummaryItem
         Dim footerItem As GridGroupSummaryItem
         If If(DatabaseModule.IsInitialized, 1, 0) = ConstantTable.ReadInt32(106720) Then Exit Sub
@@ -136,16 +136,16 @@ Partial Public Class frmQuotationMain
         summaryItem = GroupSummaryItemFactory.Invoke()
         SummaryFieldNameSetter.Invoke(summaryItem, StringTable2.GetString(121719))
         SummaryTypeSetter.Invoke(summaryItem, CType(ConstantTable.ReadInt32(106752), SummaryItemType))
-        ScheduleHolder.Invoke(summaryItem, StringTable2.GetString(31885))
-        Dim firstIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(resultGridView), summaryItem)
+        SummaryDisplayFormatSetter.Invoke(summaryItem, StringTable2.GetString(31885))
+        Dim firstIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(resultGridView), summaryItem)
         footerItem = GroupSummaryItemFactory.Invoke()
         SummaryFieldNameSetter.Invoke(footerItem, StringTable2.GetString(27584))
         SummaryTypeSetter.Invoke(footerItem, CType(ConstantTable.ReadInt32(106756), SummaryItemType))
-        ScheduleHolder.Invoke(footerItem, StringTable2.GetString(31930))
+        SummaryDisplayFormatSetter.Invoke(footerItem, StringTable2.GetString(31930))
         ' The second item is linked to the column looked up by the same name its field was given
         ' above.
-        QuarryHolder.Invoke(footerItem, CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(27584)))
-        Dim secondIndex As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(resultGridView), footerItem)
+        GroupFooterColumnSetter.Invoke(footerItem, CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(27584)))
+        Dim secondIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(resultGridView), footerItem)
     End Sub
 
 End Class

@@ -19,10 +19,10 @@ Partial Public Class frmReceivedDetail
         Dim strDes As String = ""
         ' The loop counter is a Byte, so both bounds must stay within 0 to 255. CByte raises
         ' OverflowException if the grid limit minus the offset falls below 0 or rises above 255.
-        For i As Byte = CByte(ResourceReader.ReadInt32(119680)) To CByte(KestrelHolder.GetLimit(grdDescription) - ResourceReader.ReadInt32(119684)) Step CByte(ResourceReader.ReadInt32(119704))
+        For i As Byte = CByte(ResourceReader.ReadInt32(119680)) To CByte(RowCountReader.GetLimit(grdDescription) - ResourceReader.ReadInt32(119684)) Step CByte(ResourceReader.ReadInt32(119704))
             ' Only this branch passes a third string to the join. The other branch joins the cell
             ' text alone.
-            If If(i = RoundingHolder.Invoke(Holder41.Invoke(grdDescription)) - ResourceReader.ReadInt32(119688), 1, 0) = ResourceReader.ReadInt32(119692) Then
+            If If(i = GridRowCountReader.Invoke(Holder41.Invoke(grdDescription)) - ResourceReader.ReadInt32(119688), 1, 0) = ResourceReader.ReadInt32(119692) Then
                 strDes = InstanceHolder095.Apply(strDes, SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDescription), i)), ResourceReader.ReadInt32(119696)))), StringTable2.GetString(130359))
             Else
                 strDes = DayHolder.Apply(strDes, SelfHolder134.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDescription), i)), ResourceReader.ReadInt32(119700)))))
@@ -45,7 +45,7 @@ Partial Public Class frmReceivedDetail
         ' When this flag is false, strYear stays empty and the code starts directly with the
         ' numbered part.
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119724)), ResourceReader.ReadInt32(119728))) Then
-            intYear = TextToIntegerConverter.Invoke(Formatter.Apply(SlotHolder026.Apply(WalnutHolder.Apply(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(119732)))
+            intYear = TextToIntegerConverter.Invoke(Formatter.Apply(SlotHolder026.Apply(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(119732)))
             ' A year below the threshold is shifted up by a fixed offset before formatting.
             If intYear < ResourceReader.ReadInt32(119736) Then intYear = intYear + ResourceReader.ReadInt32(119740)
             strYear = Formatter.Apply(SelfHolder007.Apply(intYear), ResourceReader.ReadInt32(119744))
@@ -89,9 +89,9 @@ Partial Public Class frmReceivedDetail
     ''' </summary>
     Private Sub OnPaperCheckChanged(sender As Object, e As EventArgs) Handles chkPaper.CheckedChanged
         If BoolConverter.Invoke(chkPaper) Then
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119776) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119776) <> 0)
         Else
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119780) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(grdDescription), StringTable2.GetString(8985)), ResourceReader.ReadInt32(119780) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
@@ -99,11 +99,11 @@ Partial Public Class frmReceivedDetail
     Private Sub OnTemplateChanged(sender As Object, e As EventArgs) Handles chkTemplate.CheckedChanged
         ' Both columns are switched together in each branch, so keep the pairs in step.
         If CheckedStateReader.Invoke(chkTemplate) Then
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119784) <> 0)
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119788) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119784) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119788) <> 0)
         Else
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119792) <> 0)
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119796) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(grdDescription), StringTable2.GetString(18470)), ResourceReader.ReadInt32(119792) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(grdDescription), StringTable2.GetString(17147)), ResourceReader.ReadInt32(119796) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
@@ -113,7 +113,7 @@ Partial Public Class frmReceivedDetail
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(119804) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(119808) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(119808) <> 0)
         End If
     End Sub
 
@@ -136,7 +136,7 @@ Partial Public Class frmReceivedDetail
         ' The mode flag must be set before the form is created.
         AppFlags.SelectMode = ResourceReader.ReadInt32(119820) <> 0
         Dim frmListAllContacs As frmEmployee = EmployeeFormFactory.Apply()
-        Dim r As DialogResult = MeterHolder.Invoke(frmListAllContacs)
+        Dim r As DialogResult = ModalDialogShower.Invoke(frmListAllContacs)
         If EmptyStringCheck.Apply(DatabaseModule.UserName) > ResourceReader.ReadInt32(119824) Or If(SlotHolder106.Apply(SelfHolder042.Apply(DatabaseModule.UserName), "", ResourceReader.ReadInt32(119828) <> 0) = ResourceReader.ReadInt32(119832), 1, 0) = ResourceReader.ReadInt32(119836) Then
             ' The selection is applied only if one of the two checks on the returned name passes.
             LoadReceivedDetail2(DatabaseModule.UserName)

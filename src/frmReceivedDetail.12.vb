@@ -17,7 +17,7 @@ Partial Public Class frmReceivedDetail
         Else
             ' The grid is checked only when the received number passes. A failing number shows its
             ' own message and skips this check.
-            isInvalid = KestrelHolder.Invoke(dgvReceivedItems) = ResourceReader.ReadInt32(120120)
+            isInvalid = RowCountReader.GetLimit(dgvReceivedItems) = ResourceReader.ReadInt32(120120)
             If isInvalid Then
 
                 Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(120124), MessageBoxButtons), CType(ResourceReader.ReadInt32(120128), MessageBoxIcon))
@@ -37,8 +37,8 @@ Partial Public Class frmReceivedDetail
     Private Sub OnLoadComboData(sender As Object, e As EventArgs) Handles cmbGodown.DoubleClick
         DatabaseModule.Caption = StringTable2.GetString(24949)
         ReportContext.ActiveDocument.Instance = My.Forms.frmManageDetail
-        Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.Instance)
-        ' If the reader is not open after MeterHolder runs, nothing is loaded and the combo is
+        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+        ' If the reader is not open after ModalDialogShower runs, nothing is loaded and the combo is
         ' left as it was.
         If DatabaseModule.IsReaderOpen Then
             Dim filter As String
@@ -86,7 +86,7 @@ Partial Public Class frmReceivedDetail
 
     Private Sub OnKeyDownCancel(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120152) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120156) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120156) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
@@ -111,7 +111,7 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     ''' <summary>
-    ''' Unlike the other KeyDown handlers, this one also calls SwiftHolder for every key that does
+    ''' Unlike the other KeyDown handlers, this one also calls SuppressKeyPressSetter for every key that does
     ''' not match, so it acts on all key presses and not just the configured one.
     ''' </summary>
     Private Sub OnKeyDownPrevious(sender As Object, e As KeyEventArgs)
@@ -119,7 +119,7 @@ Partial Public Class frmReceivedDetail
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(120180) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120184) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120184) <> 0)
         End If
     End Sub
 
@@ -144,11 +144,11 @@ Partial Public Class frmReceivedDetail
         If CheckedStateReader.Invoke(chkShowDetails) Then
             ' Each branch sets both columns from its own configured values. Totals are recomputed
             ' afterwards whichever branch ran.
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120212) <> 0)
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120216) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120212) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120216) <> 0)
         Else
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120220) <> 0)
-            MilestoneHolder.Invoke(ColumnByNameGetter.Invoke(EquipmentHolder.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120224) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgvReceivedItems), StringTable2.GetString(18470)), ResourceReader.ReadInt32(120220) <> 0)
+            ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgvReceivedItems), StringTable2.GetString(17147)), ResourceReader.ReadInt32(120224) <> 0)
         End If
         CalculateReceivedTotals()
     End Sub
@@ -188,42 +188,42 @@ Partial Public Class frmReceivedDetail
     ''' </summary>
     Private Sub OnKeyDownClose(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120244) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120248) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120248) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownSearch(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120252) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120256) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120256) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownRefresh(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120260) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120264) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120264) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownFind(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120268) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120272) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120272) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownInsert(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120276) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120280) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120280) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownHelp(sender As Object, e As KeyEventArgs)
         If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120284) Then
-            SwiftHolder.Invoke(e, ResourceReader.ReadInt32(120288) <> 0)
+            SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120288) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub

@@ -18,22 +18,22 @@ Partial Public Class frmReceivedDetail
         Else
             DatabaseModule.SqlText = InstanceHolder095.Call(StringTable2.GetString(123701), filter, StringTable2.GetString(10035))
         End If
-        cond = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(117220)
+        cond = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(117220)
         If cond Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-        cmd = PlanHolder.Call()
+        cmd = OleDbCommandFactory.Invoke()
         CommandConnectionSetter.Invoke(cmd, DatabaseModule.Connection)
-        StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
+        CommandTextSetter.Invoke(cmd, DatabaseModule.SqlText)
         DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmd)
         Try
-        newRowIndex = KestrelHolder.GetLimit(dgvReceived)
+        newRowIndex = RowCountReader.GetLimit(dgvReceived)
         DataReaderAdvancer.Invoke(DatabaseModule.Reader)
-        cond = RavenHolder.Invoke(DatabaseModule.Reader)
+        cond = ReaderHasRowsChecker.Invoke(DatabaseModule.Reader)
         If cond Then
             found = ResourceReader.ReadInt32(117224) <> 0
             Dim firstIndex As Integer = ResourceReader.ReadInt32(117228)
-            lastIndex = KestrelHolder.GetLimit(dgvReceived) - ResourceReader.ReadInt32(117232)
+            lastIndex = RowCountReader.GetLimit(dgvReceived) - ResourceReader.ReadInt32(117232)
             For rowIndex = firstIndex To lastIndex Step ResourceReader.ReadInt32(117296)
-                cond = OpalHolder.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117236))),
+                cond = ValuesEqualChecker.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117236))),
                                        SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))),
                                        ResourceReader.ReadInt32(117240) <> 0)
                 If cond Then
@@ -59,7 +59,7 @@ Partial Public Class frmReceivedDetail
             Next
             cond = (If(found, 1, 0) = ResourceReader.ReadInt32(117300))
             If cond Then
-                If AppFlags.IsQuietMode AndAlso (If(KestrelHolder.GetLimit(dgvReceived) < ResourceReader.ReadInt32(117304), 1, 0) = ResourceReader.ReadInt32(117308)) Then
+                If AppFlags.IsQuietMode AndAlso (If(RowCountReader.GetLimit(dgvReceived) < ResourceReader.ReadInt32(117304), 1, 0) = ResourceReader.ReadInt32(117308)) Then
                     MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(117312), MessageBoxButtons), CType(ResourceReader.ReadInt32(117316), MessageBoxIcon))
                     ReaderCloser.Invoke(DatabaseModule.Reader)
                     ObjectDisposer.Invoke(cmd)

@@ -97,7 +97,7 @@ Partial Public Class frmReceivedDetail
 
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Me.UnLockedBy()
-        Support.XericHolder.Invoke(Me)
+        Support.FormRedrawer.Invoke(Me)
     End Sub
 
     ''' <summary>

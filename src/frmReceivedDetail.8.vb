@@ -74,7 +74,7 @@ Partial Public Class frmReceivedDetail
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(237274)
                 Support.ReportContext.ActiveDocument.MessageForm = My.Forms.frmManageDetail
-                Dim result As DialogResult = Support.MeterHolder.Invoke(Support.ReportContext.ActiveDocument.MessageForm)
+                Dim result As DialogResult = Support.ModalDialogShower.Invoke(Support.ReportContext.ActiveDocument.MessageForm)
 
         End Select
     End Sub

@@ -11,7 +11,7 @@ Partial Public Class frmReceivedDetail
             If AppFlags.IsQuietMode Then
                 ' In quiet mode, reaching the grid limit shows a message and exits before any row
                 ' is added.
-                If If(KestrelHolder.GetLimit(dgvReceive) < ResourceReader.ReadInt32(118060), 1, 0) = ResourceReader.ReadInt32(118064) Then
+                If If(RowCountReader.GetLimit(dgvReceive) < ResourceReader.ReadInt32(118060), 1, 0) = ResourceReader.ReadInt32(118064) Then
                     Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(118068), MessageBoxButtons), CType(ResourceReader.ReadInt32(118072), MessageBoxIcon))
                     Exit Sub
                 End If
@@ -19,16 +19,16 @@ Partial Public Class frmReceivedDetail
             Dim newRowIndex As Integer = EmptyGridRowAdder.Invoke(Holder41.Invoke(dgvReceive))
             ' Each write targets a row found from the grid's current count minus an offset, so the
             ' new row must be added first or the defaults land on an existing line.
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118076))), ResourceReader.ReadInt32(118080)), ResourceReader.ReadInt32(118084) <> 0)
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118088))), ResourceReader.ReadInt32(118092)), StringTable2.GetString(124548))
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118096))), ResourceReader.ReadInt32(118100)), ResourceReader.ReadDouble(118104))
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118112))), ResourceReader.ReadInt32(118116)), ResourceReader.ReadDouble(118120))
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118128))), ResourceReader.ReadInt32(118132)), ResourceReader.ReadDouble(118136))
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118144))), ResourceReader.ReadInt32(118148)), ResourceReader.ReadDouble(118152))
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118160))), ResourceReader.ReadInt32(118164)), ResourceReader.ReadDouble(118168))
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118176))), ResourceReader.ReadInt32(118180)), ResourceReader.ReadDouble(118184))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118076))), ResourceReader.ReadInt32(118080)), ResourceReader.ReadInt32(118084) <> 0)
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118088))), ResourceReader.ReadInt32(118092)), StringTable2.GetString(124548))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118096))), ResourceReader.ReadInt32(118100)), ResourceReader.ReadDouble(118104))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118112))), ResourceReader.ReadInt32(118116)), ResourceReader.ReadDouble(118120))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118128))), ResourceReader.ReadInt32(118132)), ResourceReader.ReadDouble(118136))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118144))), ResourceReader.ReadInt32(118148)), ResourceReader.ReadDouble(118152))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118160))), ResourceReader.ReadInt32(118164)), ResourceReader.ReadDouble(118168))
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118176))), ResourceReader.ReadInt32(118180)), ResourceReader.ReadDouble(118184))
             ' The last cell gets an empty string rather than a numeric default.
-            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), RoundingHolder.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118192))), ResourceReader.ReadInt32(118196)), "")
+            CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118192))), ResourceReader.ReadInt32(118196)), "")
             ' Totals are recalculated after every default is in place so the new line counts
             ' toward them.
             CalculateReceivedTotals()
@@ -38,7 +38,7 @@ Partial Public Class frmReceivedDetail
         ' Removes the current line only on a matching entry, then recalculates so totals never
         ' include the removed line.
         If SlotHolder106.Run(entryText, StringTable2.GetString(9452), ResourceReader.ReadInt32(118200) <> 0) = ResourceReader.ReadInt32(118204) Then
-            LedgerEntryHolder.Invoke(Holder41.Invoke(dgvReceive), CurrentRowReader.Invoke(dgvReceive))
+            GridRowRemover.Invoke(Holder41.Invoke(dgvReceive), CurrentRowReader.Invoke(dgvReceive))
             CalculateReceivedTotals()
         End If
         ' Focus returns to the entry box whether or not anything was removed.
@@ -47,11 +47,11 @@ Partial Public Class frmReceivedDetail
     Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkShowDetail.CheckedChanged
         If BoolConverter.Invoke(chkDetail) Then
             LoadDetails()
-            DepositHolder.Invoke(txtDetail, ResourceReader.ReadInt32(118208) <> 0)
+            EnabledFlagSetter.Invoke(txtDetail, ResourceReader.ReadInt32(118208) <> 0)
         Else
             ' Unchecking clears the text before the state change, so no stale details remain.
             SlotHolder075.Invoke(txtDetail, "")
-            DepositHolder.Invoke(txtDetail, ResourceReader.ReadInt32(118212) <> 0)
+            EnabledFlagSetter.Invoke(txtDetail, ResourceReader.ReadInt32(118212) <> 0)
         End If
         Dim focused As Boolean = Holder043.Invoke(txtDetail)
     End Sub

@@ -44,34 +44,34 @@ Partial Public Class frmReceivedMain
         ' column on only one side breaks the lookup for that field.
         _receivedTable = DataTableFactory.Invoke()
 
-        Dim column01 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
-        Dim column02 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27341), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
-        Dim column03 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim column04 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), IsleHolder.Call(DateTimeRef.GetDateTimeTypeHandle()))
-        Dim column05 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(232424), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim column06 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(8985), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim column07 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9004), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim column08 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9027), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column09 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(18436), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column10 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32664), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column11 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32714), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column12 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(137844), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column01 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
+        Dim column02 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27341), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
+        Dim column03 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        Dim column04 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), TypeFromHandleResolver.Call(DateTimeRef.GetDateTimeTypeHandle()))
+        Dim column05 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(232424), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        Dim column06 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(8985), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        Dim column07 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9004), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        Dim column08 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9027), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column09 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(18436), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column10 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32664), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column11 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32714), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim column12 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(137844), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
 
         ' The positions written into values have to follow the order in which the columns are
         ' added above. The row is added by position, not by name.
         Dim values As Object()
         ' The call on the connection runs only when its state value equals the stored number. A
         ' connection in any other state is used as it is.
-        Dim flag As Boolean = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(124268)
+        Dim flag As Boolean = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(124268)
         If flag Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-        DatabaseModule.Command = JuniperHolder.Call(DatabaseModule.SqlText, DatabaseModule.Connection)
+        DatabaseModule.Command = ConnectionCommandFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
         Try
         ' rowCount counts every record the reader returns, not only the rows added to the table. A
         ' record rejected by the check below still raises the shown count.
         rowCount = ResourceReader.ReadInt32(124272)
         While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
-            flag = RavenHolder.Invoke(DatabaseModule.Reader)
+            flag = ReaderHasRowsChecker.Invoke(DatabaseModule.Reader)
             If flag Then
                 Dim rows As DataRowCollection = CommentHolder.Invoke(_receivedTable)
                 values = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(124276))
@@ -101,11 +101,11 @@ Partial Public Class frmReceivedMain
         ' freshly loaded rows.
         SlotHolder075.Invoke(txtSearch, "")
         Dim result As Boolean = Holder043.Invoke(txtSearch)
-        ModuleHolder.Invoke(lblRowCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
+        ControlTextWriter.Invoke(lblRowCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
         ' picRowCount is placed from two values of lblRowCount plus a stored offset. It has to be
         ' set after the label text, so that it follows the label's new size.
-        AddressHolder.Invoke(picRowCount, CompanyHolder.Invoke(lblRowCount) + ControlWidthReader.Invoke(lblRowCount) + ResourceReader.ReadInt32(124332))
-        RowMultiSelectOptionSetter.Invoke(QuailHolder.Invoke(gridReceived), ResourceReader.ReadInt32(124336) <> 0)
+        ControlLeftSetter.Invoke(picRowCount, ControlLeftReader.Invoke(lblRowCount) + ControlWidthReader.Invoke(lblRowCount) + ResourceReader.ReadInt32(124332))
+        RowMultiSelectOptionSetter.Invoke(SelectionOptionsReader.Invoke(gridReceived), ResourceReader.ReadInt32(124336) <> 0)
         ExtraCharges.Invoke(btnEdit, ResourceReader.ReadInt32(124340) <> 0)
         ExtraCharges.Invoke(btnDelete, ResourceReader.ReadInt32(124344) <> 0)
         Return _receivedTable

@@ -8,7 +8,7 @@ Partial Public Class frmReceivedMain
     ''' changed when the database check matches its stored value.
     ''' </summary>
     Private Sub BuildGridSummaryOnConfirm(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyFilterBtn.Click
-        Dim confirmResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.RebuildPrompt)
+        Dim confirmResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.RebuildPrompt)
         Dim summary1, summary2, summary3 As DevExpress.XtraGrid.GridGroupSummaryItem
         ' The initialized flag becomes 1 or 0 so it can be compared with a stored integer. When
         ' they are equal, the whole rebuild is skipped.
@@ -26,7 +26,7 @@ Partial Public Class frmReceivedMain
             End If
             GridRefresher.Invoke(Me.gvDetails)
             CostCenters.Invoke(QuantityRounder.Invoke(Me.gvDetails))
-            ShowGroupedColumnsSetter.Invoke(DepartmentHolder.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124360) <> 0)
+            ShowGroupedColumnsSetter.Invoke(ViewOptionsReader.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124360) <> 0)
             ' Each column setting looks the column up again by name. Renaming a field means
             ' changing every lookup of that name.
             GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(232424)), ResourceReader.ReadInt32(124364))
@@ -38,23 +38,23 @@ Partial Public Class frmReceivedMain
             ' to the view's summary collection.
             summary1 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(summary1, StringTable2.GetString(235996))
-            Dim summaryIndex1 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary1)
+            Dim summaryIndex1 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary1)
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124380), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             summary2 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(summary2, StringTable2.GetString(137844))
             SummaryTypeSetter.Invoke(summary2, CType(ResourceReader.ReadInt32(124384), DevExpress.Data.SummaryItemType))
-            ScheduleHolder.Invoke(summary2, StringTable2.GetString(139273))
+            SummaryDisplayFormatSetter.Invoke(summary2, StringTable2.GetString(139273))
             ' Attaches the summary to the grid column that has the same field name.
-            QuarryHolder.Invoke(summary2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(137844)))
-            Dim summaryIndex2 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary2)
+            GroupFooterColumnSetter.Invoke(summary2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(137844)))
+            Dim summaryIndex2 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary2)
 
             summary3 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(summary3, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(summary3, CType(ResourceReader.ReadInt32(124388), DevExpress.Data.SummaryItemType))
-            ScheduleHolder.Invoke(summary3, StringTable2.GetString(139318))
-            QuarryHolder.Invoke(summary3, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(18436)))
-            Dim summaryIndex3 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary3)
+            SummaryDisplayFormatSetter.Invoke(summary3, StringTable2.GetString(139318))
+            GroupFooterColumnSetter.Invoke(summary3, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(18436)))
+            Dim summaryIndex3 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary3)
         End If
     End Sub
 
@@ -80,23 +80,23 @@ Partial Public Class frmReceivedMain
                 ReportFilter.Invoke(saveDialog, ResourceReader.ReadInt32(124404) <> 0)
                 ' A file is written and opened only for one dialog result. Any other result skips
                 ' both.
-                skip = CInt(BranchHolder.Invoke(saveDialog)) = ResourceReader.ReadInt32(124408)
+                skip = CInt(DialogShower.Invoke(saveDialog)) = ResourceReader.ReadInt32(124408)
                 If skip Then
                     ' The answer to this prompt chooses which writer (GridXlsExporter or GridXlsxExporter)
                     ' exports gcDetails to the chosen path.
-                    If SlotHolder106.Run(Formatter.Run(AuditHolder.Invoke(saveDialog), ResourceReader.ReadInt32(124412)), StringTable2.GetString(33918), ResourceReader.ReadInt32(124416) <> 0) = ResourceReader.ReadInt32(124420) Then
-                        GridXlsExporter.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
+                    If SlotHolder106.Run(Formatter.Run(FileDialogFileNameReader.Invoke(saveDialog), ResourceReader.ReadInt32(124412)), StringTable2.GetString(33918), ResourceReader.ReadInt32(124416) <> 0) = ResourceReader.ReadInt32(124420) Then
+                        GridXlsExporter.Invoke(Me.gcDetails, FileDialogFileNameReader.Invoke(saveDialog))
                     Else
-                        GridXlsxExporter.Invoke(Me.gcDetails, AuditHolder.Invoke(saveDialog))
+                        GridXlsxExporter.Invoke(Me.gcDetails, FileDialogFileNameReader.Invoke(saveDialog))
                     End If
                     ' Opens the file just written, using the path taken from the dialog.
-                    Using openProcess As Process = ProcessStarter.Execute(AuditHolder.Invoke(saveDialog))
+                    Using openProcess As Process = ProcessStarter.Execute(FileDialogFileNameReader.Invoke(saveDialog))
                     End Using
                 End If
             Catch ex As Exception
                 ' Failures from the dialog, the export or the opening step all end up here and are
                 ' reported with the exception text.
-                Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+                Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             ' This call is outside the Try, so it runs whether the export succeeded or threw.
             ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124432) <> 0)
@@ -117,7 +117,7 @@ Partial Public Class frmReceivedMain
             PriceHistory.Invoke(saveDialog, StringTable2.GetString(34003))
             DialogFileNameSetter.Invoke(saveDialog, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
             ReportFilter.Invoke(saveDialog, ResourceReader.ReadInt32(124444) <> 0)
-            skip = CInt(BranchHolder.Invoke(saveDialog)) = ResourceReader.ReadInt32(124448)
+            skip = CInt(DialogShower.Invoke(saveDialog)) = ResourceReader.ReadInt32(124448)
             If skip Then
                 ' The view setting is applied before the printing system is created.
                 PrintAutoWidthSetter.Invoke(ControlAccessor.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124452) <> 0)
@@ -125,23 +125,23 @@ Partial Public Class frmReceivedMain
                 printLink = ListItemFactory.Run(printSystem)
                 ' gcDetails is attached to the link before PrintLinkDocumentCreator and the export call use
                 ' it.
-                BellHolder.Invoke(printLink, Me.gcDetails)
+                PrintLinkComponentSetter.Invoke(printLink, Me.gcDetails)
                 PrintLinkDocumentCreator.Invoke(printLink)
-                PdfExporter.Invoke(PrintingSystemReader.Invoke(printLink), AuditHolder.Invoke(saveDialog))
+                PdfExporter.Invoke(PrintingSystemReader.Invoke(printLink), FileDialogFileNameReader.Invoke(saveDialog))
                 printLink.Dispose()
                 printSystem.Dispose()
-                Using openProcess As Process = ProcessStarter.Execute(AuditHolder.Invoke(saveDialog))
+                Using openProcess As Process = ProcessStarter.Execute(FileDialogFileNameReader.Invoke(saveDialog))
                 End Using
             End If
             Catch ex As Exception
-                Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+                Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124456) <> 0)
         End If
     End Sub
 
     Private Sub AddReceivedGroupSummaries(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyFilterItem.Click
-        Dim confirmResult As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SummaryPrompt)
+        Dim confirmResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.SummaryPrompt)
         ' Uses the same 1/0 comparison as BuildGridSummaryOnConfirm. This table is built with
         ' AppFlags.CurrentMode as well.
         If Not (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(124460)) Then
@@ -158,15 +158,15 @@ Partial Public Class frmReceivedMain
             Dim gridsum1 As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(gridsum1, StringTable2.GetString(235996))
             SummaryTypeSetter.Invoke(gridsum1, CType(ResourceReader.ReadInt32(124476), DevExpress.Data.SummaryItemType))
-            ScheduleHolder.Invoke(gridsum1, StringTable2.GetString(31885))
-            Dim summaryIndex1 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum1)
+            SummaryDisplayFormatSetter.Invoke(gridsum1, StringTable2.GetString(31885))
+            Dim summaryIndex1 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum1)
 
             Dim gridsum2 As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(gridsum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(gridsum2, CType(ResourceReader.ReadInt32(124480), DevExpress.Data.SummaryItemType))
-            ScheduleHolder.Invoke(gridsum2, StringTable2.GetString(31930))
-            QuarryHolder.Invoke(gridsum2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(27584)))
-            Dim summaryIndex2 As Integer = ItemHolder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum2)
+            SummaryDisplayFormatSetter.Invoke(gridsum2, StringTable2.GetString(31930))
+            GroupFooterColumnSetter.Invoke(gridsum2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(27584)))
+            Dim summaryIndex2 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum2)
         End If
     End Sub
 

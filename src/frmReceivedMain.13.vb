@@ -44,14 +44,14 @@ Partial Public Class frmReceivedMain
         _receivedTable = DataTableFactory.Invoke()
         ' The column name strings here must stay the same as the reader field names read
         ' below, in the same order as the rowValues slots.
-        Dim firstColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), IsleHolder.Call(Int32Ref.GetInt32TypeHandle()))
-        Dim secondColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim thirdColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), IsleHolder.Call(DateTimeRef.GetDateTimeTypeHandle()))
-        Dim fourthColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(11681), IsleHolder.Call(StringRef.GetStringTypeHandle()))
-        Dim fifthColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27584), IsleHolder.Call(DoubleRef.GetDoubleTypeHandle()))
+        Dim firstColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
+        Dim secondColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        Dim thirdColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), TypeFromHandleResolver.Call(DateTimeRef.GetDateTimeTypeHandle()))
+        Dim fourthColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(11681), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        Dim fifthColumn As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27584), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
 
-        If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(124560) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-        DatabaseModule.Command = JuniperHolder.Call(DatabaseModule.SqlText, DatabaseModule.Connection)
+        If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(124560) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
+        DatabaseModule.Command = ConnectionCommandFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
         ' Command and Reader live in the shared DatabaseModule, so this overwrites whatever
         ' another caller left there.
         DatabaseModule.Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
@@ -61,7 +61,7 @@ Partial Public Class frmReceivedMain
         ' rowCount goes up for every record read, including those the inner check skips, so
         ' the count shown can exceed the rows in the table.
         While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
-            If RavenHolder.Invoke(DatabaseModule.Reader) Then
+            If ReaderHasRowsChecker.Invoke(DatabaseModule.Reader) Then
                 Dim rows As DataRowCollection = CommentHolder.Invoke(_receivedTable)
                 rowValues = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(124568))
                 rowValues(ResourceReader.ReadInt32(124572)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(241398))
@@ -81,11 +81,11 @@ Partial Public Class frmReceivedMain
         End Try
         SlotHolder075.Invoke(txtSearch, "")
         Holder043.Invoke(txtSearch)
-        ModuleHolder.Invoke(lblCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
+        ControlTextWriter.Invoke(lblCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
         ' Placed from two measurements of lblCount plus a fixed offset, so it must run after
         ' the count text is set on the line above.
-        AddressHolder.Invoke(lblBesideCount, CompanyHolder.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(124596))
-        RowMultiSelectOptionSetter.Invoke(QuailHolder.Invoke(grdReceived), ResourceReader.ReadInt32(124600) <> 0)
+        ControlLeftSetter.Invoke(lblBesideCount, ControlLeftReader.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(124596))
+        RowMultiSelectOptionSetter.Invoke(SelectionOptionsReader.Invoke(grdReceived), ResourceReader.ReadInt32(124600) <> 0)
         ExtraCharges.Invoke(ctlFirstOption, ResourceReader.ReadInt32(124604) <> 0)
         ExtraCharges.Invoke(ctlSecondOption, ResourceReader.ReadInt32(124608) <> 0)
         ' The returned table is the same instance kept in _receivedTable.

@@ -5,9 +5,9 @@ Partial Class frmReceivedMain
 
     Private Sub Initialize()
         ' Each value below is read from resources; an integer flag other than zero means true.
-        RowMultiSelectOptionSetter.Invoke(QuailHolder.Invoke(dataGrid), ResourceReader.ReadInt32(122072) <> 0)
-        GridMultiSelectSetter.Invoke(QuailHolder.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122076), DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode))
-        CheckBoxSelectorHeaderSetter.Invoke(QuailHolder.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122080), DevExpress.Utils.DefaultBoolean))
+        RowMultiSelectOptionSetter.Invoke(SelectionOptionsReader.Invoke(dataGrid), ResourceReader.ReadInt32(122072) <> 0)
+        GridMultiSelectSetter.Invoke(SelectionOptionsReader.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122076), DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode))
+        CheckBoxSelectorHeaderSetter.Invoke(SelectionOptionsReader.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122080), DevExpress.Utils.DefaultBoolean))
 
         'カラム設定.
         Dim wCol As DevExpress.XtraGrid.Columns.GridColumn = GridColumnFactory.Invoke()
@@ -65,10 +65,10 @@ Partial Class frmReceivedMain
         ' grvSummary is declared above but first assigned here, from the main view of grdSummary
         ' cast to a GridView; the settings below touch only that grid.
         grvSummary = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(grdSummary))
-        DeliveryRoutes.Invoke(DepartmentHolder.Invoke(grvSummary), ResourceReader.ReadInt32(122152) <> 0)
+        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(grvSummary), ResourceReader.ReadInt32(122152) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(grvSummary), ResourceReader.ReadInt32(122156) <> 0)
-        SupplierHolder.Invoke(AppointmentHolder.Invoke(grvSummary), ResourceReader.ReadInt32(122160) <> 0)
-        TableOrders.Invoke(AppointmentHolder.Invoke(grvSummary), ResourceReader.ReadInt32(122164) <> 0)
+        FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(grvSummary), ResourceReader.ReadInt32(122160) <> 0)
+        TableOrders.Invoke(MenuOptionsReader.Invoke(grvSummary), ResourceReader.ReadInt32(122164) <> 0)
 
         ' Every font in this block uses the same family name; only the size and style vary.
         Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122168), CType(ResourceReader.ReadInt32(122172), FontStyle)))
@@ -80,17 +80,17 @@ Partial Class frmReceivedMain
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122200)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122204)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122208)))
-        WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(dataGrid), ResourceReader.ReadInt32(122212) <> 0)
-        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid))), CType(ResourceReader.ReadInt32(122216), DevExpress.Utils.WordWrap))
+        RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(dataGrid), ResourceReader.ReadInt32(122212) <> 0)
+        WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid))), CType(ResourceReader.ReadInt32(122216), DevExpress.Utils.WordWrap))
         ' The DefaultBoolean values read here can also mean Default, which leaves the grid's own
         ' setting in force.
-        PagerHolder.Invoke(DepartmentHolder.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122220), DevExpress.Utils.DefaultBoolean))
-        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122224), DevExpress.Utils.DefaultBoolean))
-        TernHolder.Invoke(DepartmentHolder.Invoke(dataGrid), ResourceReader.ReadInt32(122228) <> 0)
+        VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122220), DevExpress.Utils.DefaultBoolean))
+        HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122224), DevExpress.Utils.DefaultBoolean))
+        RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(dataGrid), ResourceReader.ReadInt32(122228) <> 0)
         FocusRectStyleSetter.Invoke(dataGrid, CType(ResourceReader.ReadInt32(122232), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
         UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid))), ResourceReader.ReadInt32(122236) <> 0)
-        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(dataGrid), ResourceReader.ReadInt32(122240) <> 0)
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(dataGrid), ResourceReader.ReadInt32(122244) <> 0)
+        FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(dataGrid), ResourceReader.ReadInt32(122240) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(dataGrid), ResourceReader.ReadInt32(122244) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(dataGrid), CType(ResourceReader.ReadInt32(122248), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
     End Sub
 

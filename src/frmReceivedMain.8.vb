@@ -33,7 +33,7 @@ Partial Public Class frmReceivedMain
                 End If
             Catch ex As Exception
                 ' A failing query also ends the method before the prompt.
-                MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
+                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
                 Exit Sub
             End Try
             rst = CByte(DefaultButtonMessageBoxShower.Invoke(DayHolder.Execute(StringTable2.GetString(249409), VNo), StringTable2.GetString(32208), ResourceReader.ReadInt32(123572), ResourceReader.ReadInt32(123576), ResourceReader.ReadInt32(123580)))
@@ -41,10 +41,10 @@ Partial Public Class frmReceivedMain
                 DatabaseModule.SqlText = DayHolder.Execute(StringTable2.GetString(249512), SlotHolder009.Execute(RecID))
                 ' The shared connection is opened only when its state matches the stored value, so
                 ' an open connection is reused.
-                If YewHolder.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(123588) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
-                cmd = PlanHolder.Execute()
+                If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(123588) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
+                cmd = OleDbCommandFactory.Invoke()
                 CommandConnectionSetter.Invoke(cmd, DatabaseModule.Connection)
-                StatusBarHolder.Invoke(cmd, DatabaseModule.SqlText)
+                CommandTextSetter.Invoke(cmd, DatabaseModule.SqlText)
                 DatabaseModule.Reader = CommandReaderExecutor.Invoke(cmd)
                 Try
                 While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
@@ -56,7 +56,7 @@ Partial Public Class frmReceivedMain
                     SqlParts(ResourceReader.ReadInt32(123608)) = SlotHolder009.Execute(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                     SqlParts(ResourceReader.ReadInt32(123612)) = ""
                     DatabaseModule.SqlText = SharedHolder031.Execute(SqlParts)
-                    ZincHolder.Invoke(_database, DatabaseModule.SqlText)
+                    SqlStatementRunner.Invoke(_database, DatabaseModule.SqlText)
                 End While
                 Finally
                 ' The reader is closed before the statements that follow.
@@ -64,24 +64,24 @@ Partial Public Class frmReceivedMain
                 End Try
                 StrSQL = DayHolder.Execute(StringTable2.GetString(249615), SlotHolder009.Execute(RecID))
                 ' The second statement runs only if the first one reports success.
-                If ZincHolder.Invoke(_database, StrSQL) Then
+                If SqlStatementRunner.Invoke(_database, StrSQL) Then
                     StrSQL = DayHolder.Execute(StringTable2.GetString(240588), SlotHolder009.Execute(RecID))
-                    ZincHolder.Invoke(_database, StrSQL)
-                    MeterHolder.Invoke(ReportContext.ActiveDocument.ReceiptForm)
+                    SqlStatementRunner.Invoke(_database, StrSQL)
+                    ModalDialogShower.Invoke(ReportContext.ActiveDocument.ReceiptForm)
                 End If
                 BarcodeLabels.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived))
-                ModuleHolder.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(PanelRegistry.Invoke(gvReceived)), StringTable2.GetString(29550)))
+                ControlTextWriter.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(PanelRegistry.Invoke(gvReceived)), StringTable2.GetString(29550)))
                 ' lblCountTail is placed from two measures of lblCount plus a fixed offset, so it
                 ' moves when the count text changes.
-                AddressHolder.Invoke(lblCountTail, CompanyHolder.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(123616))
+                ControlLeftSetter.Invoke(lblCountTail, ControlLeftReader.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(123616))
             End If
         Catch ex As Exception
-            MessageBoxPrompter.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
+            MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
         End Try
     End Sub
 
     Private Sub ConfirmClose(sender As Object, e As EventArgs) Handles FilterDateBtn.Click
-        MeterHolder.Invoke(ReportContext.ActiveDocument.SummaryForm)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.SummaryForm)
         ' The flag becomes 1 or 0 so it can be compared with the stored integer.
         If If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(123620) Then Exit Sub
         ' Masking with &HFF keeps only the low 8 bits, so CByte cannot overflow.

@@ -192,7 +192,7 @@ Partial Public Class frmReceivedMain
     End Function
 
     Private Sub CloseOtherForm(ByVal window As Form)
-        XericHolder.Invoke(window)
+        FormRedrawer.Invoke(window)
     End Sub
 
     Private Sub LoadInventoryData()

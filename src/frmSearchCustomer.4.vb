@@ -137,7 +137,7 @@ Partial Public Class frmSearchCustomer
                 ' The search text goes through three substitutions, each with an empty
                 ' replacement. The result is written back to txtSearch before the grid is
                 ' reloaded.
-                SlotHolder075.Run(txtSearch, PolicyHolder.Run(PolicyHolder.Run(FiscalYearHolder.Invoke(SelfHolder042.Invoke(Holder045.Run(txtSearch)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(129076), ResourceReader.ReadInt32(129080), CType(ResourceReader.ReadInt32(129084), CompareMethod)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
+                SlotHolder075.Run(txtSearch, TextReplacer.Invoke(TextReplacer.Invoke(FiscalYearHolder.Invoke(SelfHolder042.Invoke(Holder045.Run(txtSearch)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(129076), ResourceReader.ReadInt32(129080), CType(ResourceReader.ReadInt32(129084), CompareMethod)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
                 GridBinder.Run(GridControl1, LoadCustomers(ResourceReader.ReadInt32(129088) <> 0, ResourceReader.ReadInt32(129092)))
                 InitializeSearchGrid()
                 QuasarHolder.Run(Me)
@@ -153,7 +153,7 @@ Partial Public Class frmSearchCustomer
         ' Only one key runs the search. PerformSearch receives the event before KeyHandledSetter
         ' changes it.
         If PurchaseLedger.Run(e) = ResourceReader.ReadInt32(129096) Then
-            Me.PerformSearch(LedgerHolder.Invoke(sender), e)
+            Me.PerformSearch(BoxedValueCopier.Invoke(sender), e)
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(129100) <> 0)
         End If
     End Sub
@@ -169,19 +169,19 @@ Partial Public Class frmSearchCustomer
     ''' </summary>
     Public Sub GroupAllData()
         GridRefresher.Run(GridView3)
-        YarrowHolder.Run(ProtectedSelfHolder123.Run(GridView3), ResourceReader.ReadInt32(129104) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Run(GridView3), ResourceReader.ReadInt32(129104) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Run(GridView3), CType(ResourceReader.ReadInt32(129108), GroupFooterShowMode))
         Dim col As GridColumn = GridColumnFactory.Invoke()
         col = CypressHolder.Run(UnitHolder.Run(GridView3), StringTable2.GetString(14163))
         SummaryTypeSetter.Run(ColumnSummaryItemGetter.Invoke(col), CType(ResourceReader.ReadInt32(129112), SummaryItemType))
-        ScheduleHolder.Run(ColumnSummaryItemGetter.Invoke(col), StringTable2.GetString(31559))
-        Dim summaryItem As GridGroupSummaryItem = WatermarkHolder.Run(QuantityRounder.Run(GridView3), CType(ResourceReader.ReadInt32(129116), SummaryItemType), StringTable2.GetString(14163))
+        SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(col), StringTable2.GetString(31559))
+        Dim summaryItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Run(GridView3), CType(ResourceReader.ReadInt32(129116), SummaryItemType), StringTable2.GetString(14163))
     End Sub
 
     Private Sub HandleGroupChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' When this test on the grid's main view holds, the handler does nothing and the form
         ' stays open.
-        If PanelRegistry.Run(GridViewCaster.TryCastToGridView(PortalHolder.Run(GridControl1))) = ResourceReader.ReadInt32(129120) Then
+        If PanelRegistry.Run(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(GridControl1))) = ResourceReader.ReadInt32(129120) Then
         Else
             ' The chosen value is written to the shared DatabaseModule.UserName before the form
             ' closes. HandleCloseClick closes without writing it, so closing that way leaves the

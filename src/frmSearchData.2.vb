@@ -10,7 +10,7 @@ Partial Public Class frmSearchData
                 Support.SlotHolder075.Execute(SearchBox, Support.SelfHolder042.Invoke(Support.Holder045.Execute(SearchBox)))
                 ' The text is rewritten before LoadSearchResults runs, so the results come
                 ' from the cleaned text rather than the typed text.
-                Support.SlotHolder075.Execute(SearchBox, Support.PolicyHolder.Execute(Support.PolicyHolder.Execute(Support.FiscalYearHolder.Invoke(Support.Holder045.Execute(SearchBox), Support.StringTable2.GetString(232), "", Support.ResourceReader.ReadInt32(129876), Support.ResourceReader.ReadInt32(129880), CType(Support.ResourceReader.ReadInt32(129884), CompareMethod)), Support.StringTable2.GetString(10647), ""), Support.StringTable2.GetString(10650), ""))
+                Support.SlotHolder075.Execute(SearchBox, Support.TextReplacer.Invoke(Support.TextReplacer.Invoke(Support.FiscalYearHolder.Invoke(Support.Holder045.Execute(SearchBox), Support.StringTable2.GetString(232), "", Support.ResourceReader.ReadInt32(129876), Support.ResourceReader.ReadInt32(129880), CType(Support.ResourceReader.ReadInt32(129884), CompareMethod)), Support.StringTable2.GetString(10647), ""), Support.StringTable2.GetString(10650), ""))
                 LoadSearchResults(Support.ResourceReader.ReadInt32(129888) <> 0)
                 ' Only the confirming key is marked handled. Other keys reach the box as
                 ' usual.

@@ -13,15 +13,15 @@ Partial Public Class frmStartControl
         Dim total As Double
         Dim isMatch As Boolean
         Try
-            DatabaseModule.Command = PlanHolder.Run()
-            ' ConnectionOpener runs on the shared connection only when YewHolder's result for it equals
+            DatabaseModule.Command = OleDbCommandFactory.Invoke()
+            ' ConnectionOpener runs on the shared connection only when ConnectionStateReader's result for it equals
             ' the stored value.
-            isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134304)
+            isMatch = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134304)
             If isMatch Then
                 ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
             CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
-            StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
+            CommandTextSetter.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
             reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             ' The sum starts from a stored value rather than from the first row, so a query with
             ' no rows shows that starting value. Each row adds the same column as a Double; rows
@@ -35,7 +35,7 @@ Partial Public Class frmStartControl
             ObjectDisposer.Invoke(DatabaseModule.Command)
             ' The label is only replaced after every row has been read, so a failure part-way
             ' leaves the previous figure showing.
-            ModuleHolder.Invoke(lblDailySales, InstanceHolder095.Run(StringTable2.GetString(264396), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+            ControlTextWriter.Invoke(lblDailySales, InstanceHolder095.Run(StringTable2.GetString(264396), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
@@ -44,7 +44,7 @@ Partial Public Class frmStartControl
             ' Only an exception whose text check scores above the stored limit leads to the
             ' message and the helper start. Every other exception is dropped here, and the label
             ' keeps whatever it showed before.
-            isMatch = TextPositionFinder.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134316), CompareMethod)) > ResourceReader.ReadInt32(134320)
+            isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134316), CompareMethod)) > ResourceReader.ReadInt32(134320)
             If isMatch Then
                 Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134324), MessageBoxButtons), CType(ResourceReader.ReadInt32(134328), MessageBoxIcon))
                 Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
@@ -66,13 +66,13 @@ Partial Public Class frmStartControl
         Dim total As Double
         Dim isMatch As Boolean
         Try
-            DatabaseModule.Command = PlanHolder.Run()
-            isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134336)
+            DatabaseModule.Command = OleDbCommandFactory.Invoke()
+            isMatch = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134336)
             If isMatch Then
                 ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
             CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
-            StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
+            CommandTextSetter.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
             reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             total = ResourceReader.ReadDouble(134340)
             Do While DataReaderAdvancer.Invoke(reader)
@@ -80,13 +80,13 @@ Partial Public Class frmStartControl
             Loop
             ReaderCloser.Invoke(reader)
             ObjectDisposer.Invoke(DatabaseModule.Command)
-            ModuleHolder.Invoke(lblWeeklySales, InstanceHolder095.Run(StringTable2.GetString(265352), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+            ControlTextWriter.Invoke(lblWeeklySales, InstanceHolder095.Run(StringTable2.GetString(265352), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
                 ObjectDisposer.Invoke(DatabaseModule.Command)
             End If
-            isMatch = TextPositionFinder.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134348), CompareMethod)) > ResourceReader.ReadInt32(134352)
+            isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134348), CompareMethod)) > ResourceReader.ReadInt32(134352)
             If isMatch Then
                 Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
                 Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
@@ -106,13 +106,13 @@ Partial Public Class frmStartControl
         Dim total As Double
         Dim isMatch As Boolean
         Try
-            DatabaseModule.Command = PlanHolder.Run()
-            isMatch = CInt(YewHolder.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134368)
+            DatabaseModule.Command = OleDbCommandFactory.Invoke()
+            isMatch = CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ResourceReader.ReadInt32(134368)
             If isMatch Then
                 ConnectionOpener.Invoke(DatabaseModule.Connection)
             End If
             CommandConnectionSetter.Invoke(DatabaseModule.Command, DatabaseModule.Connection)
-            StatusBarHolder.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
+            CommandTextSetter.Invoke(DatabaseModule.Command, DatabaseModule.SqlText)
             reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             total = ResourceReader.ReadDouble(134372)
             Do While DataReaderAdvancer.Invoke(reader)
@@ -120,13 +120,13 @@ Partial Public Class frmStartControl
             Loop
             ReaderCloser.Invoke(reader)
             ObjectDisposer.Invoke(DatabaseModule.Command)
-            ModuleHolder.Invoke(lblMonthlySales, InstanceHolder095.Run(StringTable2.GetString(265929), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+            ControlTextWriter.Invoke(lblMonthlySales, InstanceHolder095.Run(StringTable2.GetString(265929), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
                 ObjectDisposer.Invoke(DatabaseModule.Command)
             End If
-            isMatch = TextPositionFinder.Invoke(ConsignmentHolder.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134380), CompareMethod)) > ResourceReader.ReadInt32(134384)
+            isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134380), CompareMethod)) > ResourceReader.ReadInt32(134384)
             If isMatch Then
                 Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
                 Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
@@ -139,7 +139,7 @@ Partial Public Class frmStartControl
     Private Sub ShowCustomerForm(sender As Object, e As EventArgs) Handles TileCustomer.Click
         AppFlags.IsNavigating = ResourceReader.ReadInt32(134400) <> 0
         ' An already open customer screen is reused and only docked again. AboutBox and
-        ' HotelHolder run only for a new instance.
+        ' WindowShower run only for a new instance.
         If ReminderQueue.Run().OfType(Of frmCustomer)().Any() Then
             Dim customerForm As frmCustomer = ReportContext.ActiveDocument.frmCustomer
             Dim focused As Boolean = Holder043.Invoke(customerForm)
@@ -149,7 +149,7 @@ Partial Public Class frmStartControl
             Dim newCustomerForm As frmCustomer = ReportContext.ActiveDocument.frmCustomer
             AboutBox.Invoke(newCustomerForm, ReportContext.ActiveDocument.frmMain)
             TerminalLock.Invoke(newCustomerForm, CType(ResourceReader.ReadInt32(134408), DockStyle))
-            HotelHolder.Invoke(newCustomerForm)
+            WindowShower.Invoke(newCustomerForm)
             newCustomerForm = CustomerFormHolder.Value
         End If
     End Sub
@@ -166,7 +166,7 @@ Partial Public Class frmStartControl
             Dim newEmployeeForm As frmEmployee = ReportContext.ActiveDocument.frmEmployee
             AboutBox.Invoke(newEmployeeForm, ReportContext.ActiveDocument.frmMain)
             TerminalLock.Invoke(newEmployeeForm, CType(ResourceReader.ReadInt32(134420), DockStyle))
-            HotelHolder.Invoke(newEmployeeForm)
+            WindowShower.Invoke(newEmployeeForm)
             newEmployeeForm = EmployeeFormHolder.Value
         End If
     End Sub
@@ -183,7 +183,7 @@ Partial Public Class frmStartControl
             Dim newProductForm As frmProduct = ReportContext.ActiveDocument.frmProduct
             AboutBox.Invoke(newProductForm, ReportContext.ActiveDocument.frmMain)
             TerminalLock.Invoke(newProductForm, CType(ResourceReader.ReadInt32(134432), DockStyle))
-            HotelHolder.Invoke(newProductForm)
+            WindowShower.Invoke(newProductForm)
             newProductForm = ProductFormHolder.ProductForm
         End If
     End Sub
@@ -212,7 +212,7 @@ Partial Public Class frmStartControl
                 newInvoiceMain = ReportContext.ActiveDocument.frmInvoiceMain
                 AboutBox.Invoke(newInvoiceMain, ReportContext.ActiveDocument.frmMain)
                 TerminalLock.Invoke(newInvoiceMain, CType(ResourceReader.ReadInt32(134444), DockStyle))
-                HotelHolder.Invoke(newInvoiceMain)
+                WindowShower.Invoke(newInvoiceMain)
                 newInvoiceMain = InvoiceMainFormHolder.Value
             End If
         End If

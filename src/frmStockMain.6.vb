@@ -101,14 +101,14 @@ Partial Public Class frmStockMain
 
                     ' The linked-record delete and the completion message run only when the first
                     ' delete succeeds.
-                    If ZincHolder.Run(_dataBase, strSQL) Then
+                    If SqlStatementRunner.Invoke(_dataBase, strSQL) Then
 
                         strSQL = DayHolder.Invoke(StringTable2.GetString(240588), SlotHolder009.Invoke(itemId))
 
                         ' This result is not checked, so a failure here leaves no message.
-                        ZincHolder.Run(_dataBase, strSQL)
+                        SqlStatementRunner.Invoke(_dataBase, strSQL)
 
-                        MeterHolder.Run(ReportContext.ActiveDocument.CompletedMessage)
+                        ModalDialogShower.Invoke(ReportContext.ActiveDocument.CompletedMessage)
 
                     End If
 
@@ -117,7 +117,7 @@ Partial Public Class frmStockMain
 
                     Call ConfigureGridColumns()
 
-                    SortHolder.Run(Me)
+                    StockListLayoutRefresher.Run(Me)
 
                 End If
             End If
@@ -127,7 +127,7 @@ Partial Public Class frmStockMain
 
     Private Sub OnCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bni_NewStockControllerTransaction.Click
 
-        MeterHolder.Run(ReportContext.ActiveDocument.ClosingMessage)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.ClosingMessage)
 
         ' The closing message always shows, but the grid is rebuilt only when the database reports
         ' it is initialized.
@@ -137,7 +137,7 @@ Partial Public Class frmStockMain
 
             Call InitializeGridColumns()
 
-            SortHolder.Run(Me)
+            StockListLayoutRefresher.Run(Me)
         End If
 
     End Sub

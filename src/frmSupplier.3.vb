@@ -14,10 +14,10 @@ Partial Class frmSupplier
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = supplierView
         ' A stored integer becomes a flag by "<> 0", so any nonzero value, not just 1, turns the
         ' option on.
-        DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(139552) <> 0)
+        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(139552) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(139556) <> 0)
-        SupplierHolder.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(139560) <> 0)
-        TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(139564) <> 0)
+        FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(139560) <> 0)
+        TableOrders.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(139564) <> 0)
         ' Everything from here applies to GridView2, not to the view taken from grdSupplier.
         Dim deletedView As DevExpress.XtraGrid.Views.Grid.GridView = GridView2
         AutoWidthSetter.Invoke(deletedView, ResourceReader.ReadInt32(139568))
@@ -29,15 +29,15 @@ Partial Class frmSupplier
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139592)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139596)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139600)))
-        WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(deletedView), ResourceReader.ReadInt32(139604) <> 0)
+        RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(deletedView), ResourceReader.ReadInt32(139604) <> 0)
         ' CType to an enum does not range-check, so an out-of-range stored integer is passed
         ' through unchanged.
-        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView))), CType(ResourceReader.ReadInt32(139608), DevExpress.Utils.WordWrap))
-        PagerHolder.Invoke(DepartmentHolder.Invoke(deletedView), CType(ResourceReader.ReadInt32(139612), DevExpress.Utils.DefaultBoolean))
-        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(deletedView), CType(ResourceReader.ReadInt32(139616), DevExpress.Utils.DefaultBoolean))
-        TernHolder.Invoke(DepartmentHolder.Invoke(deletedView), ResourceReader.ReadInt32(139620) <> 0)
+        WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView))), CType(ResourceReader.ReadInt32(139608), DevExpress.Utils.WordWrap))
+        VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(deletedView), CType(ResourceReader.ReadInt32(139612), DevExpress.Utils.DefaultBoolean))
+        HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(deletedView), CType(ResourceReader.ReadInt32(139616), DevExpress.Utils.DefaultBoolean))
+        RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(deletedView), ResourceReader.ReadInt32(139620) <> 0)
         FocusRectStyleSetter.Invoke(deletedView, CType(ResourceReader.ReadInt32(139624), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
         UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView))), ResourceReader.ReadInt32(139628) <> 0)
-        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(deletedView), ResourceReader.ReadInt32(139632) <> 0)
+        FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(deletedView), ResourceReader.ReadInt32(139632) <> 0)
     End Sub
 End Class

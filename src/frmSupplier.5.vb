@@ -117,10 +117,10 @@ Partial Public Class frmSupplier
         mainView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(BodyGridControl))
         DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140164)))
         view = mainView
-        DeliveryRoutes.Invoke(DepartmentHolder.Invoke(view), ResourceReader.ReadInt32(140168) <> 0)
+        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(140168) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(140172) <> 0)
-        SupplierHolder.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(140176) <> 0)
-        TableOrders.Invoke(AppointmentHolder.Invoke(view), ResourceReader.ReadInt32(140180) <> 0)
+        FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(140176) <> 0)
+        TableOrders.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(140180) <> 0)
         view = SharedGridViewHolder.Grid
 
         masterView = BodyMasterView1
@@ -135,19 +135,19 @@ Partial Public Class frmSupplier
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140216)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140220)))
         Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140224)))
-        WeirHolder.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140228) <> 0)
+        RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140228) <> 0)
         ' The WordWrap value is cast without a range check, like the other enum casts here.
-        TaxHolder.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), CType(ResourceReader.ReadInt32(140232), WordWrap))
+        WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), CType(ResourceReader.ReadInt32(140232), WordWrap))
         ' The stored integer is cast straight to DefaultBoolean, not compared with zero like the
         ' nearby flags, so it must hold a defined DefaultBoolean member.
-        PagerHolder.Invoke(DepartmentHolder.Invoke(masterView), CType(ResourceReader.ReadInt32(140236), DefaultBoolean))
+        VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(masterView), CType(ResourceReader.ReadInt32(140236), DefaultBoolean))
         ' Same rule as above: this value is a DefaultBoolean member, not a 0/1 flag.
-        HorizontalLinesSetter.Invoke(DepartmentHolder.Invoke(masterView), CType(ResourceReader.ReadInt32(140240), DefaultBoolean))
-        TernHolder.Invoke(DepartmentHolder.Invoke(masterView), ResourceReader.ReadInt32(140244) <> 0)
+        HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(masterView), CType(ResourceReader.ReadInt32(140240), DefaultBoolean))
+        RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(masterView), ResourceReader.ReadInt32(140244) <> 0)
         FocusRectStyleSetter.Invoke(masterView, CType(ResourceReader.ReadInt32(140248), DrawFocusRectStyle))
         UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), ResourceReader.ReadInt32(140252) <> 0)
-        FocusedCellAppearanceSetter.Invoke(QuailHolder.Invoke(masterView), ResourceReader.ReadInt32(140256) <> 0)
-        YarrowHolder.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140260) <> 0)
+        FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(masterView), ResourceReader.ReadInt32(140256) <> 0)
+        FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140260) <> 0)
         ' The GroupFooterShowMode value is cast unchecked, so a stored number must match a member
         ' of that enum.
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(masterView), CType(ResourceReader.ReadInt32(140264), GroupFooterShowMode))

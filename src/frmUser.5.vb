@@ -20,9 +20,9 @@ Partial Public Class frmUser
             sqlParts(ResourceReader.ReadInt32(143860)) = StringTable2.GetString(22544)
             sqlParts(ResourceReader.ReadInt32(143864)) = FlagTextConverter.Invoke(GetCheckedByte(chkActive))
             sqlParts(ResourceReader.ReadInt32(143868)) = StringTable2.GetString(22544)
-            sqlParts(ResourceReader.ReadInt32(143872)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143876), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143872)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(CurrentDateTimeReader.Invoke())), CType(ResourceReader.ReadInt32(143876), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143880)) = StringTable2.GetString(22544)
-            sqlParts(ResourceReader.ReadInt32(143884)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143888), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143884)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(CurrentDateTimeReader.Invoke())), CType(ResourceReader.ReadInt32(143888), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143892)) = StringTable2.GetString(22544)
             sqlParts(ResourceReader.ReadInt32(143896)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
             sqlParts(ResourceReader.ReadInt32(143900)) = StringTable2.GetString(22676)
@@ -40,7 +40,7 @@ Partial Public Class frmUser
             sqlParts(ResourceReader.ReadInt32(143940)) = StringTable2.GetString(280163)
             sqlParts(ResourceReader.ReadInt32(143944)) = FlagTextConverter.Invoke(GetCheckedByte(chkActive))
             sqlParts(ResourceReader.ReadInt32(143948)) = StringTable2.GetString(61327)
-            sqlParts(ResourceReader.ReadInt32(143952)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(WalnutHolder.Run())), CType(ResourceReader.ReadInt32(143956), DateFormat))
+            sqlParts(ResourceReader.ReadInt32(143952)) = InstanceHolder093.Run(ValueToDateConverter.Invoke(GeneralDateTextConverter.Invoke(CurrentDateTimeReader.Invoke())), CType(ResourceReader.ReadInt32(143956), DateFormat))
             sqlParts(ResourceReader.ReadInt32(143960)) = StringTable2.GetString(61368)
             sqlParts(ResourceReader.ReadInt32(143964)) = SelfHolder007.Run(RecordStore.Flags.CurrentUserId)
             sqlParts(ResourceReader.ReadInt32(143968)) = StringTable2.GetString(280190)
@@ -48,8 +48,8 @@ Partial Public Class frmUser
             sqlParts(ResourceReader.ReadInt32(143976)) = ""
             DatabaseModule.SqlText = SharedHolder031.Run(sqlParts)
         End If
-        If ZincHolder.Invoke(_dataBase, DatabaseModule.SqlText) Then
-            Dim result As DialogResult = MeterHolder.Invoke(ReportContext.ActiveDocument.SavedMessage)
+        If SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText) Then
+            Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.SavedMessage)
             PendingEventsProcessor.Execute()
         End If
         PageLayout.Invoke(Holder41.Invoke(grdUsers))

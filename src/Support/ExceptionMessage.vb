@@ -4,7 +4,7 @@ Namespace Global.Support
 ''' </summary>
 Friend NotInheritable Class ExceptionMessage
     Friend Shared Function Invoke(ByVal ex As Exception) As String
-        Return ConsignmentHolder.Invoke(ex)
+        Return ExceptionMessageReader.Invoke(ex)
     End Function
 End Class
 End Namespace

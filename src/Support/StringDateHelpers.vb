@@ -11,10 +11,10 @@ Namespace Global.Support
         Function NormalizeText(ByVal cadena As String) As String
             ' This runs before the four substitutions below, so they work on its output rather
             ' than on the caller's text.
-            cadena = NectarHolder.Execute(cadena)
+            cadena = WhiteSpaceTrimmer.Execute(cadena)
             ' The substitutions apply innermost first, and each one reuses the same replacement
             ' entry. When patterns overlap, reordering them changes the result.
-            Dim cadena_encriptada As String = PolicyHolder.Execute(PolicyHolder.Execute(PolicyHolder.Execute(PolicyHolder.Execute(cadena, StringTable2.GetString(283542), StringTable2.GetString(3422)), StringTable2.GetString(283563), StringTable2.GetString(3422)), StringTable2.GetString(283588), StringTable2.GetString(3422)), StringTable2.GetString(283617), StringTable2.GetString(3422))
+            Dim cadena_encriptada As String = TextReplacer.Invoke(TextReplacer.Invoke(TextReplacer.Invoke(TextReplacer.Invoke(cadena, StringTable2.GetString(283542), StringTable2.GetString(3422)), StringTable2.GetString(283563), StringTable2.GetString(3422)), StringTable2.GetString(283588), StringTable2.GetString(3422)), StringTable2.GetString(283617), StringTable2.GetString(3422))
             If If(SlotHolder106.Invoke(Formatter.Invoke(cadena_encriptada, ResourceReader.ReadInt32(144648)), StringTable2.GetString(3422), ResourceReader.ReadInt32(144652) <> 0) = ResourceReader.ReadInt32(144656), 1, 0) = ResourceReader.ReadInt32(144660) Then
                 cadena_encriptada = DayHolder.Invoke(cadena_encriptada, StringTable2.GetString(3422))
             End If
@@ -80,7 +80,7 @@ Namespace Global.Support
         Function GetCurrentSecondText() As String
             ' The current time is read once, so the comparison and the formatted result use the
             ' same reading.
-            Dim dia As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(WalnutHolder.Invoke()), StringTable2.GetString(19164)), ResourceReader.ReadInt32(144812)))
+            Dim dia As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(19164)), ResourceReader.ReadInt32(144812)))
             ' Values below the bound are shifted by a fixed amount before formatting. The shift
             ' does not apply at or above the bound.
             If dia < ResourceReader.ReadInt32(144816) Then
@@ -90,7 +90,7 @@ Namespace Global.Support
         End Function
 
         Function GetCurrentDayText() As String
-            Dim entrada_al_mes As String = DateCalculator.Invoke(SlotHolder026.Invoke(CObj(WalnutHolder.Invoke()), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144828), ResourceReader.ReadInt32(144832))
+            Dim entrada_al_mes As String = DateCalculator.Invoke(SlotHolder026.Invoke(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144828), ResourceReader.ReadInt32(144832))
             Return entrada_al_mes
         End Function
 
@@ -156,7 +156,7 @@ Namespace Global.Support
         Function IsNumericValue(ByVal mes As Integer, ByVal gestion As String) As Boolean
             Dim val As Boolean = ResourceReader.ReadInt32(144956) <> 0
             ' The first matching test returns at once; the later tests never see the input.
-            Dim bisiesto As Boolean = GoodsHolder.Invoke(SelfHolder007.Invoke(mes)) = ResourceReader.ReadInt32(144960)
+            Dim bisiesto As Boolean = CharacterCodeReader.Invoke(SelfHolder007.Invoke(mes)) = ResourceReader.ReadInt32(144960)
             If bisiesto Then
                 Return ResourceReader.ReadInt32(144964) <> 0
             Else
@@ -240,11 +240,11 @@ Namespace Global.Support
             Try
                 ' GarbageCollectionRunner runs in Finally, so it runs after either the normal path or the error
                 ' path.
-                Dim v As Integer = ComObjectReleaser.Invoke(LedgerHolder.Invoke(texto))
-                texto = PayloadHolder.Payload
+                Dim v As Integer = ComObjectReleaser.Invoke(BoxedValueCopier.Invoke(texto))
+                texto = NothingHolder.Payload
             Catch exception As Exception
                 NavigationBar.Invoke(exception)
-                texto = PayloadHolder.Payload
+                texto = NothingHolder.Payload
                 FilterPanel.Invoke()
             Finally
                 GarbageCollectionRunner.Invoke()
@@ -254,8 +254,8 @@ Namespace Global.Support
         Function ConfirmNonEmpty(ByVal cadena As String) As Boolean
             ' The message box appears only when the count is above the bound. Otherwise the method
             ' returns with no dialog.
-            If CInt(ProcessArrayMeter.GetProcessCount(PrintJobHolder.Invoke(cadena))) > ResourceReader.ReadInt32(145100) Then
-                Dim dialogo_resultado As DialogResult = RoomHolder.Invoke(StringTable2.GetString(283673), StringTable2.GetString(283776), CType(ResourceReader.ReadInt32(145104), MessageBoxButtons), CType(ResourceReader.ReadInt32(145108), MessageBoxIcon))
+            If CInt(ProcessArrayMeter.GetProcessCount(ProcessesByNameFinder.Invoke(cadena))) > ResourceReader.ReadInt32(145100) Then
+                Dim dialogo_resultado As DialogResult = MessageBoxShower.Invoke(StringTable2.GetString(283673), StringTable2.GetString(283776), CType(ResourceReader.ReadInt32(145104), MessageBoxButtons), CType(ResourceReader.ReadInt32(145108), MessageBoxIcon))
                 Return ResourceReader.ReadInt32(145112) <> 0
             Else
                 Return ResourceReader.ReadInt32(145116) <> 0
@@ -280,10 +280,10 @@ Namespace Global.Support
             ' This test is made on the original text before anything is removed. segundo_entro
             ' carries its result to the end, where it decides whether the prefix entry 284018 is
             ' added.
-            Dim condicion As Boolean = RowanHolder.Invoke(Numero_original) < ResourceReader.ReadDouble(145124)
+            Dim condicion As Boolean = LeadingNumberParser.Invoke(Numero_original) < ResourceReader.ReadDouble(145124)
             If condicion Then
                 segundo_entro = ResourceReader.ReadInt32(145132) <> 0
-                Numero_original = PolicyHolder.Execute(Numero_original, StringTable2.GetString(3428), "")
+                Numero_original = TextReplacer.Invoke(Numero_original, StringTable2.GetString(3428), "")
             End If
             completo = String.Empty
             entrada_decimal = ""
@@ -307,10 +307,10 @@ Namespace Global.Support
                 partes = UnitsOfMeasure.Invoke(Numero_original, StringTable2.GetString(3425), ResourceReader.ReadInt32(145180), CType(ResourceReader.ReadInt32(145184), CompareMethod))
                 argumentos = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(145188))
                 argumentos(ResourceReader.ReadInt32(145192)) = ResourceReader.ReadInt32(145196)
-                entero = StaffRoster.Invoke(ObjectToDoubleConverter.Invoke(DispatchHolder.Invoke(partes, argumentos, NameList.Names)))
+                entero = StaffRoster.Invoke(ObjectToDoubleConverter.Invoke(LateIndexReader.Invoke(partes, argumentos, NameList.Names)))
                 argumentos = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(145200))
                 argumentos(ResourceReader.ReadInt32(145204)) = ResourceReader.ReadInt32(145208)
-                decimales = SharedHolder062.Invoke(DispatchHolder.Invoke(partes, argumentos, NameList.Names))
+                decimales = SharedHolder062.Invoke(LateIndexReader.Invoke(partes, argumentos, NameList.Names))
             Else
                 ' Without the split, the whole value becomes the integer part and decimales comes
                 ' from a fixed number.
@@ -476,7 +476,7 @@ Namespace Global.Support
                 Try
                     ' The stream is disposed as soon as it opens, so this only probes whether the
                     ' mode, access and share flags are accepted.
-                    Using fs As FileStream = PrairieHolder.Invoke(path, CType(ResourceReader.ReadInt32(145472), FileMode), CType(ResourceReader.ReadInt32(145476), FileAccess), CType(ResourceReader.ReadInt32(145480), FileShare))
+                    Using fs As FileStream = FileStreamOpener.Invoke(path, CType(ResourceReader.ReadInt32(145472), FileMode), CType(ResourceReader.ReadInt32(145476), FileAccess), CType(ResourceReader.ReadInt32(145480), FileShare))
                     End Using
                 Catch exception As Exception
                     NavigationBar.Invoke(exception)

@@ -1,9 +1,0 @@
-Namespace Global.Support
-Friend NotInheritable Class PayloadHolder
-    ''' <summary>
-    ''' Always Nothing: callers pass it where no value is given (no title, no data source) and
-    ''' assign it to let go of a reference.
-    ''' </summary>
-    Friend Shared ReadOnly Payload As Object = Nothing
-End Class
-End Namespace
