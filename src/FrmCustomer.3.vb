@@ -65,11 +65,11 @@ Partial Public Class frmCustomer
             DatabaseModule.Command = ConnectionCommandFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
             rs = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             dt = DataTableFactory.Invoke()
-            PasswordPolicy.Run(dt, rs)
+            DataTableLoader.Apply(dt, rs)
             GridBinder.Run(gcElgants, dt)
             Dim countLabel As Label = lblCount
             Dim prefix As String = StringTable2.GetString(29531)
-            count = DiscountRules.Run(CommentHolder.Run(dt))
+            count = DataRowCountReader.Apply(CommentHolder.Run(dt))
             ControlTextWriter.Invoke(countLabel, InstanceHolder095.Invoke(prefix, ValueFormatter.Invoke(count, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             ResourceDisposer.Invoke(dt)
             gridView = gvElgants
@@ -92,7 +92,7 @@ Partial Public Class frmCustomer
             gridView = SharedGridViewHolder.Grid
         Catch ex As Exception
             If rs IsNot Nothing AndAlso Not rs.IsClosed Then ReaderCloser.Invoke(rs)
-            Dim result As DialogResult = CashDrawerLog.Invoke(ExceptionMessageReader.Invoke(ex))
+            Dim result As DialogResult = MessageShower.Invoke(ExceptionMessageReader.Invoke(ex))
         End Try
         ' This sits outside the Try, so it also runs after a failed load once the error has been
         ' handled.

@@ -66,14 +66,14 @@ Partial Public Class arCashReceiptTax5x9
     Private Sub ApplyPageSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149836)))
-        Support.CreditNotes.SetValue(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149840)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149840)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149844)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149848)))
         ' PrinterMode is read once here, so a change to it during this call has no effect until
         ' the next time page settings are applied.
         Dim printerMode As Integer = Support.AppFlags.PrinterMode
         If printerMode = Support.ResourceReader.ReadInt32(149852) Then
-            Support.ContextMenu.SetValue(settings, Support.ResourceReader.ReadInt32(149856))
+            Support.PageOrientationSetter.Invoke(settings, Support.ResourceReader.ReadInt32(149856))
             Support.PaperKindSetter.Invoke(Support.PageSettingsGetter.Invoke(Me), Support.ResourceReader.ReadInt32(149860))
             Support.PaperHeightSetter.Invoke(settings, Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149864)))
             Support.PaperWidthSetter.Invoke(settings, Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(149868)))

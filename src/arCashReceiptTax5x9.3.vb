@@ -53,7 +53,7 @@ Partial Public Class arCashReceiptTax5x9
             ProtectedSelfHolder040.Apply(txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm.txtTotal)), StringTable2.GetString(9062)))
             ' The words come from the formatted total field, so this must follow the total
             ' assignment.
-            ProtectedSelfHolder040.Apply(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Apply(txtTotal)))))
+            ProtectedSelfHolder040.Apply(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Invoke(TextConverter.Apply(txtTotal)))))
             blnResult = BoolConverter.Apply(detailForm.chkShowComment)
             If blnResult Then
                 ProtectedSelfHolder040.Apply(txtComment, DayHolder.Invoke("", SelfHolder042.Apply(TextReplacer.Invoke(Holder045.Apply(detailForm.txtComment), StringTable2.GetString(232), ""))))

@@ -50,7 +50,7 @@ Partial Public Class arCashReceiptTaxA5
 			ProtectedSelfHolder040.Invoke(txtTotal, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(cashForm.txtTotal)), StringTable2.GetString(9062)))
 			' The words are built from the total box just set, not from the screen, so this must
 			' follow the total line.
-			ProtectedSelfHolder040.Invoke(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Execute(DoubleConverter.Execute(TextConverter.Invoke(txtTotal)))))
+			ProtectedSelfHolder040.Invoke(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Execute(TextConverter.Invoke(txtTotal)))))
 			f = BoolConverter.Invoke(cashForm.chkRemarks)
 			If f Then
 				ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Execute("", SelfHolder042.Invoke(TextReplacer.Invoke(Holder045.Invoke(cashForm.txtRemarks), StringTable2.GetString(232), ""))))

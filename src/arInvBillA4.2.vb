@@ -63,11 +63,11 @@ Partial Public Class arInvBillA4
     Private Sub ConfigurePage(sender As Object, e As System.EventArgs) Handles Me.PageStart
         Dim settings As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161916)))
-        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161920)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161920)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161924)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Scale(Support.ResourceReader.ReadSingle(161928)))
         ' Orientation is set before the paper kind is chosen.
-        Support.ContextMenu.Invoke(settings, CType(Support.ResourceReader.ReadInt32(161932), DataDynamics.ActiveReports.Document.PageOrientation))
+        Support.PageOrientationSetter.Invoke(settings, CType(Support.ResourceReader.ReadInt32(161932), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only the values 0 and 1 choose a paper kind. Any other value leaves the paper kind as it
         ' already was.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Settings.PaperSize)

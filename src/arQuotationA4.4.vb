@@ -34,7 +34,7 @@ Partial Public Class arQuotationA4
 
         Me.txtAmountDue.Text = Format(CDbl(fQuotationDetail.txtAmountDue.Text), StringTable2.GetString(9062))
         ' The words are built from the amount due, not from the net amount.
-        Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(CDbl(Me.txtAmountDue.Text)))
+        Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(CDbl(Me.txtAmountDue.Text)))
 
         If fQuotationDetail.chkShowNotes.Checked Then
             Me.txtNotes.Text = "" & Trim(fQuotationDetail.txtNotes.Text.Replace(StringTable2.GetString(232), ""))

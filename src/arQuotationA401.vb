@@ -64,10 +64,10 @@ Partial Public Class arQuotationA401
 		' Four values are applied through the PageMarginsReader result of the same settings object, each
 		' first going through InstanceHolder108.Convert.
 		Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171540)))
-		Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171544)))
+		Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171544)))
 		Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171548)))
 		Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Convert(Support.ResourceReader.ReadSingle(171552)))
-		Support.ContextMenu.Invoke(settings, Support.ResourceReader.ReadInt32(171556))
+		Support.PageOrientationSetter.Invoke(settings, Support.ResourceReader.ReadInt32(171556))
 		' Only PaperType results 0 and 1 call PaperKindSetter. Any other value skips it, so that
 		' setting keeps whatever it held when the report started.
 		Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Options.PaperType)

@@ -75,10 +75,10 @@ Partial Public Class arQuotationA402
         Dim c As DataDynamics.ActiveReports.PageSettings = PageSettingsGetter.Invoke(Me)
         ' These margin values go through ConvertUnit before being applied.
         LeftMarginSetter.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174824)))
-        CreditNotes.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174828)))
+        RightMarginSetter.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174828)))
         TopMarginSetter.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174832)))
         BottomMarginSetter.Invoke(PageMarginsReader.Invoke(c), InstanceHolder108.ConvertUnit(ConstantTable.ReadSingle(174836)))
-        Support.ContextMenu.Invoke(c, CType(ConstantTable.GetValue(174840), DataDynamics.ActiveReports.Document.PageOrientation))
+        Support.PageOrientationSetter.Invoke(c, CType(ConstantTable.GetValue(174840), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only results 0 and 1 set a paper kind. Any other value leaves the paper size as it was
         ' before this handler ran, so a new tax mode needs its own Case here.
         Select Case ReceiptHolder.Invoke(ReportContext.ActiveDocument.Params.CodeTypeTaxSQL)

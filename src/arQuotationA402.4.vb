@@ -32,7 +32,7 @@ Partial Public Class arQuotationA402
         End If
         Me.txtTotTTC.Text = Format(CDbl(fDoc.txtTotTTC.Text), StringTable2.GetString(9062))
         ' Words are built from the formatted total, so they match the printed figure.
-        Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(Me.txtTotTTC.Text)))
+        Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(CDbl(Me.txtTotTTC.Text)))
         If fDoc.chkShowClientMF.Checked Then
             Me.txtClientMF.Text = "" & Trim(fDoc.txtClientMF.Text.Replace(StringTable2.GetString(232), ""))
         Else

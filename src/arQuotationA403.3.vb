@@ -37,7 +37,7 @@ Partial Public Class arQuotationA403
 
         txtTotalToPay.Text = Format(CDbl(objParent.txtTotalToPay.Text), StringTable2.GetString(9062))
         ' The words come from the formatted total, so they match the printed figure.
-        txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(StaffRoster.AmountToWords(CDbl(txtTotalToPay.Text)))
+        txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(CDbl(txtTotalToPay.Text)))
 
         If objParent.chkShowNote.Checked Then
             ' When the box is unchecked the note is always blank.

@@ -38,7 +38,7 @@ Partial Public Class arReceiptA401
                         Call ProtectedSelfHolder040.Invoke(Me.txtBalance, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtTotal)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtAdvance)) - DoubleConverter.Execute(TextConverter.Invoke(Me.txtPaid)), StringTable2.GetString(9062)))
                     End If
                     Call ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Execute(DoubleConverter.Execute(Holder045.Invoke(.txtNetAmount)), StringTable2.GetString(9062)))
-                    Call ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Execute(DoubleConverter.Execute(TextConverter.Invoke(Me.txtNetAmount)))))
+                    Call ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Execute(TextConverter.Invoke(Me.txtNetAmount)))))
                     If BoolConverter.Invoke(.chkShowPaymentTerms) Then
                         ' Payment terms print only when the screen's box is ticked; otherwise
                         ' the field is blanked.

@@ -35,10 +35,10 @@ Partial Public Class arReceiptA404
 
         ' Every margin and page call below writes to the same settings object fetched above.
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197820)))
-        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197824)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197824)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197828)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(rptPageSettings), Support.InstanceHolder108.ConvertUnits(Support.ResourceReader.ReadSingle(197832)))
-        Support.ContextMenu.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197836), DataDynamics.ActiveReports.Document.PageOrientation))
+        Support.PageOrientationSetter.Invoke(rptPageSettings, CType(Support.ResourceReader.ReadInt32(197836), DataDynamics.ActiveReports.Document.PageOrientation))
 
         ' There is no Case Else, so any other format value leaves the paper kind and the extra
         ' size values unchanged.

@@ -3,6 +3,6 @@ Partial Public Class arReceiptA404
     ''' The amount in words that the receipt prints, under the name its code calls it by.
     ''' </summary>
     Private Function AmountInWords(ByVal value As Double) As String
-        Return Support.StaffRoster.AmountToWords(value)
+        Return Support.AmountToTextConverter.Invoke(value)
     End Function
 End Class

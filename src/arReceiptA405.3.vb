@@ -50,7 +50,7 @@ Partial Public Class arReceiptA405
 				ProtectedSelfHolder040.Invoke(txtTotal, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(detailForm.txtTotal)), StringTable2.GetString(9062)))
 				' The words come from the text already placed in txtTotal, so this has to
 				' follow the line that fills it.
-				ProtectedSelfHolder040.Invoke(txtTotalInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Invoke(txtTotal)))))
+				ProtectedSelfHolder040.Invoke(txtTotalInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Invoke(TextConverter.Invoke(txtTotal)))))
 				x = BoolConverter.Invoke(detailForm.chkReference)
 				If x Then
 					ProtectedSelfHolder040.Invoke(txtReference, DayHolder.Invoke("", TextReplacer.Invoke(SelfHolder042.Invoke(Holder045.Invoke(detailForm._referenceDocTextBox)), StringTable2.GetString(232), "")))

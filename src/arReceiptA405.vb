@@ -72,10 +72,10 @@ Partial Public Class arReceiptA405
     Private Sub OnReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
         Dim c As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201056)))
-        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201060)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201060)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201064)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.Apply(Support.ResourceReader.ReadSingle(201068)))
-        Support.ContextMenu.Invoke(c, Support.ResourceReader.ReadInt32(201072))
+        Support.PageOrientationSetter.Invoke(c, Support.ResourceReader.ReadInt32(201072))
         ' Only paper options 0, 1 and 2 set the paper size; any other value leaves the page
         ' settings as the earlier steps left them.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Current.PaperOption)

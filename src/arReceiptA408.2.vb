@@ -69,11 +69,11 @@ Partial Public Class arReceiptA408
         ' These four calls set the page margins on the same margins object taken from pstSetting;
         ' each value passes through ConvertUnit first.
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211312)))
-        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211316)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211316)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211320)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(pstSetting), Support.InstanceHolder108.ConvertUnit(Support.ResourceReader.ReadSingle(211324)))
         ' Orientation is set before the paper kind so that each run starts from the same layout.
-        Support.ContextMenu.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211328), PageOrientation))
+        Support.PageOrientationSetter.Invoke(pstSetting, CType(Support.ResourceReader.ReadInt32(211328), PageOrientation))
         ' The company paper setting picks the paper kind; any value other than 0, 1 or 2 leaves
         ' the paper kind as the page settings already had it.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.CompInfo.Paper)

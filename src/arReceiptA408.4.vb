@@ -50,7 +50,7 @@ Partial Public Class arReceiptA408
                     Support.ProtectedSelfHolder040.Invoke(Me.txtBalance, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtTotalAmount)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtDiscount)) - Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtAdvance)), Support.StringTable2.GetString(9062)))
                 End If
                 Support.ProtectedSelfHolder040.Invoke(Me.txtAmountReceived, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(rptFrmPayment.txtAmountReceived)), Support.StringTable2.GetString(9062)))
-                Support.ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Execute(Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtAmountReceived)))))
+                Support.ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, Support.StringDateHelpers.ConvertCharacterSet(Support.AmountToTextConverter.Invoke(Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.txtAmountReceived)))))
             Else
                 Support.ProtectedSelfHolder040.Invoke(Me.txtTotalAmount, Support.Holder045.Invoke(rptFrmPayment.txtMaskText))
                 Support.ProtectedSelfHolder040.Invoke(Me.txtDiscount, Support.Holder045.Invoke(rptFrmPayment.txtMaskText))

@@ -32,12 +32,12 @@ Partial Public Class arReceiptA409
     Private Sub ConfigurePage(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim ps As DataDynamics.ActiveReports.PageSettings = PageSettingsGetter.Invoke(Me)
         LeftMarginSetter.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215316)))
-        CreditNotes.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215320)))
+        RightMarginSetter.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215320)))
         TopMarginSetter.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215324)))
         BottomMarginSetter.Invoke(PageMarginsReader.Invoke(ps), InstanceHolder108.Scale(ResourceReader.ReadSingle(215328)))
         ' CType to an enum does not check the value, so an integer outside PageOrientation is
         ' passed on unchanged.
-        Support.ContextMenu.Invoke(ps, CType(ResourceReader.ReadInt32(215332), DataDynamics.ActiveReports.Document.PageOrientation))
+        Support.PageOrientationSetter.Invoke(ps, CType(ResourceReader.ReadInt32(215332), DataDynamics.ActiveReports.Document.PageOrientation))
 
         ' There is no Case Else, so any other paper option leaves the paper size as it was. Only
         ' option 2 also sets the two extra page values.

@@ -56,7 +56,7 @@ Partial Public Class arReceiptA409
                 Support.ProtectedSelfHolder040.Invoke(txtAmount, Support.SlotHolder026.Apply(Support.DoubleConverter.Apply(Support.Holder045.Invoke(oForm._grandTotalTextBox)), Support.StringTable2.GetString(9062)))
                 ' The words are built from the formatted amount text just written above, so this
                 ' line must follow the amount line.
-                Support.ProtectedSelfHolder040.Invoke(txtAmountInWords, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Apply(Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtAmount)))))
+                Support.ProtectedSelfHolder040.Invoke(txtAmountInWords, Support.StringDateHelpers.ConvertCharacterSet(Support.AmountToTextConverter.Invoke(Support.DoubleConverter.Apply(Support.TextConverter.Invoke(txtAmount)))))
                 bFlag = Support.BoolConverter.Invoke(oForm.chkShowRemarks)
                 If bFlag Then
                     ' The remarks text is passed through a substitution on a table string before

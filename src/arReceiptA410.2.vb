@@ -41,10 +41,10 @@ Partial Public Class arReceiptA410
         Dim x As DataDynamics.ActiveReports.PageSettings
         x = Support.PageSettingsGetter.Invoke(Me)
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219564)))
-        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219568)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219568)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219572)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(x), Support.InstanceHolder108.ToReportUnits(Support.ResourceReader.ReadSingle(219576)))
-        Support.ContextMenu.Invoke(x, CType(Support.ResourceReader.ReadInt32(219580), DataDynamics.ActiveReports.Document.PageOrientation))
+        Support.PageOrientationSetter.Invoke(x, CType(Support.ResourceReader.ReadInt32(219580), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only the three listed setting values change the paper kind. Any other value keeps the
         ' current paper kind. Only case 2 also sets two sizes, which go through ToReportUnits like
         ' the margins.

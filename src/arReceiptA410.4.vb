@@ -51,7 +51,7 @@ Partial Public Class arReceiptA410
                     Support.ProtectedSelfHolder040.Invoke(txtAmountDue, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(.txtAmountDue)), Support.StringTable2.GetString(9062)))
                     ' This depends on txtAmountDue being set on the line above, because the
                     ' wording is built from that report field's formatted text, not from the form.
-                    Support.ProtectedSelfHolder040.Invoke(txtAmountText, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Run(Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtAmountDue)))))
+                    Support.ProtectedSelfHolder040.Invoke(txtAmountText, Support.StringDateHelpers.ConvertCharacterSet(Support.AmountToTextConverter.Invoke(Support.DoubleConverter.Run(Support.TextConverter.Invoke(txtAmountDue)))))
                     If Support.BoolConverter.Invoke(.chkPrintRemarks) Then
                         Support.ProtectedSelfHolder040.Invoke(txtRemarks, Support.DayHolder.Run("", Support.TextReplacer.Invoke(Support.SelfHolder042.Run(Support.Holder045.Invoke(.txtRemarks)), Support.StringTable2.GetString(232), "")))
                     Else

@@ -26,7 +26,7 @@ Partial Public Class arReceiptForm6Layer
                 ProtectedSelfHolder040.Invoke(Me.txtDesc, InstanceHolder095.Call(TextConverter.Invoke(Me.txtDesc), StringTable2.GetString(130359), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222900)))))))
             End If
 
-            ProtectedSelfHolder040.Invoke(Me.txtQuantity, InstanceHolder095.Call(SlotHolder026.Call(MemoryPool.Call(BoxedValueCopier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222904))))), StringTable2.GetString(9062)), StringTable2.GetString(69588), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222908)))))))
+            ProtectedSelfHolder040.Invoke(Me.txtQuantity, InstanceHolder095.Call(SlotHolder026.Call(LeadingNumberReader.Invoke(BoxedValueCopier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222904))))), StringTable2.GetString(9062)), StringTable2.GetString(69588), SelfHolder042.Call(SharedHolder062.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222908)))))))
         End With
 
         If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.ShowPrices) Then

@@ -72,13 +72,13 @@ Partial Public Class arReceiptForm6Layer
         'LAYOUT DECLARAIONS-START
         Dim settings As DataDynamics.ActiveReports.PageSettings = PageSettingsGetter.Invoke(Me)
         LeftMarginSetter.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222812)))
-        CreditNotes.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222816)))
+        RightMarginSetter.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222816)))
         ' Both parts are passed through ConvertUnits before adding, so they share one unit. With a
         ' HeightAdjustment of zero only the base value remains. CSng narrows the Double quotient
         ' to Single.
         TopMarginSetter.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222820)) + InstanceHolder108.ConvertUnits(CSng(AppFlags.HeightAdjustment / ResourceReader.ReadDouble(222824))))
         BottomMarginSetter.Invoke(PageMarginsReader.Invoke(settings), InstanceHolder108.ConvertUnits(ResourceReader.ReadSingle(222832)))
-        Support.ContextMenu.Invoke(settings, CType(ResourceReader.ReadInt32(222836), PageOrientation))
+        Support.PageOrientationSetter.Invoke(settings, CType(ResourceReader.ReadInt32(222836), PageOrientation))
         ' Only one bin value triggers the paper change. Every other bin keeps the margins and
         ' orientation set above.
         Dim printerBin As Integer = ReceiptHolder.Invoke(ReportContext.ActiveDocument.Settings.PrinterBin)

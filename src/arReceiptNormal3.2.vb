@@ -34,10 +34,10 @@ Partial Public Class arReceiptNormal3
 		Dim c As DataDynamics.ActiveReports.PageSettings = Support.PageSettingsGetter.Invoke(Me)
 		' All four margins are set on the settings read at the top, before the paper branch runs.
 		Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233608)))
-		Support.CreditNotes.Apply(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233612)))
+		Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233612)))
 		Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233616)))
 		Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(c), Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233620)))
-		Support.ContextMenu.SetOrientation(c, CType(Support.ConstantTable.ReadInt32(233624), DataDynamics.ActiveReports.Document.PageOrientation))
+		Support.PageOrientationSetter.Invoke(c, CType(Support.ConstantTable.ReadInt32(233624), DataDynamics.ActiveReports.Document.PageOrientation))
 		' PaperType values other than 0 to 3 leave the paper kind unchanged and keep only the
 		' margins and orientation set above.
 		Select Case Support.ReceiptHolder.ToInt32(Support.ReportContext.ActiveDocument.Settings.PaperType)
@@ -53,7 +53,7 @@ Partial Public Class arReceiptNormal3
 			Case 3
 				' This replaces the orientation set before the Select, so that earlier call must
 				' stay ahead of it.
-				Support.ContextMenu.SetOrientation(c, CType(Support.ConstantTable.ReadInt32(233648), DataDynamics.ActiveReports.Document.PageOrientation))
+				Support.PageOrientationSetter.Invoke(c, CType(Support.ConstantTable.ReadInt32(233648), DataDynamics.ActiveReports.Document.PageOrientation))
 				Support.PaperKindSetter.Invoke(Support.PageSettingsGetter.Invoke(Me), CType(Support.ConstantTable.ReadInt32(233652), System.Drawing.Printing.PaperKind))
 				Support.PaperHeightSetter.Invoke(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233656)))
 				Support.PaperWidthSetter.Invoke(c, Support.InstanceHolder108.ConvertUnits(Support.ConstantTable.ReadSingle(233660)))

@@ -54,7 +54,7 @@ Partial Public Class arReceiptTaxA4
                     ProtectedSelfHolder040.Invoke(Me.txtAmount, SlotHolder026.Evaluate(DoubleConverter.Evaluate(Holder045.Invoke(.txtAmount)), StringTable2.GetString(9062)))
                     ' The words are built from the formatted txtAmount text, not from the form
                     ' field, so this line must follow the one that fills txtAmount.
-                    ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Evaluate(DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtAmount)))))
+                    ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Evaluate(TextConverter.Invoke(Me.txtAmount)))))
                     If BoolConverter.Invoke(._printRemarkCheckBox) Then
                         ProtectedSelfHolder040.Invoke(Me.txtNote, DayHolder.Evaluate("", TextReplacer.Invoke(SelfHolder042.Evaluate(Holder045.Invoke(._remarkTextBox)), StringTable2.GetString(232), "")))
                     Else

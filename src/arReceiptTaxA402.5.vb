@@ -52,7 +52,7 @@ Partial Public Class arReceiptTaxA402
                 ProtectedSelfHolder040.Apply(txtPaid, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(detailForm.txtPaid)), StringTable2.GetString(9062)))
                 ' Reads txtPaid after it is set on the line above, so the words always follow the
                 ' paid amount as written on the receipt.
-                ProtectedSelfHolder040.Apply(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Apply(txtPaid)))))
+                ProtectedSelfHolder040.Apply(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Invoke(TextConverter.Apply(txtPaid)))))
             Else
                 ' With amounts hidden, every amount field shows the form's txtBlankValue text. The
                 ' amount in words is left empty instead.

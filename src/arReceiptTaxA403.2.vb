@@ -34,12 +34,12 @@ Partial Public Class arReceiptTaxA403
         ' The four margin values are read from the constant table. Each goes through
         ' InstanceHolder108.Apply before being set.
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252028)))
-        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252032)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252032)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252036)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(settings), Support.InstanceHolder108.Apply(Support.ConstantTable.ReadSingle(252040)))
         ' The stored integer is cast straight to PageOrientation, so it must be a defined
         ' member of that enum.
-        Support.ContextMenu.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252044), DataDynamics.ActiveReports.Document.PageOrientation))
+        Support.PageOrientationSetter.Invoke(settings, CType(Support.ConstantTable.ReadInt32(252044), DataDynamics.ActiveReports.Document.PageOrientation))
         ' Only selector values 0, 1 and 2 change the paper kind. Any other value leaves the
         ' paper kind as it was.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Current.PaperSize)

@@ -1,8 +1,8 @@
 Partial Public Class arReceiptTaxA403
     ''' <summary>
-    ''' The amount written out in words (StaffRoster.AmountToWords).
+    ''' The amount written out in words (AmountToTextConverter.Invoke).
     ''' </summary>
     Private Shared Function ConvertAllmontToStr(ByVal value As Double) As String
-        Return Support.StaffRoster.AmountToWords(value)
+        Return Support.AmountToTextConverter.Invoke(value)
     End Function
 End Class

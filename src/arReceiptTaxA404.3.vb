@@ -39,11 +39,11 @@ Partial Public Class arReceiptTaxA404
 
         ' All four values on this settings object go through Scale.
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256448)))
-        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256452)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256452)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256456)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(objPageSettings), Support.InstanceHolder108.Scale(Support.ConstantTable.ReadSingle(256460)))
         ' Orientation is set before the paper kind, for every page format.
-        Support.ContextMenu.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256464), DataDynamics.ActiveReports.Document.PageOrientation))
+        Support.PageOrientationSetter.Invoke(objPageSettings, CType(Support.ConstantTable.ReadInt32(256464), DataDynamics.ActiveReports.Document.PageOrientation))
 
         ' Formats other than 0, 1 and 2 fall through with no paper kind set here.
         Select Case Support.ReceiptHolder.Invoke(Support.ReportContext.ActiveDocument.Current.PageFormat)

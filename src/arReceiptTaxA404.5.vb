@@ -65,7 +65,7 @@ Partial Public Class arReceiptTaxA404
                 txtPayableAmount.Text = Format(CDbl(frmDetails.txtPayableAmount.Text), Support.StringTable2.GetString(9062))
                 ' The amount in words is built from the formatted payable text, so it matches
                 ' the printed figure.
-                txtAmountInWords.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Invoke(CDbl(txtPayableAmount.Text)))
+                txtAmountInWords.Text = Support.StringDateHelpers.ConvertCharacterSet(Support.AmountToTextConverter.Invoke(CDbl(txtPayableAmount.Text)))
             Else
                 ' Every amount box shows the same placeholder. The VAT rate label is still
                 ' filled, and only the amount in words is emptied.

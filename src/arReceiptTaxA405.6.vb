@@ -72,7 +72,7 @@ Partial Public Class arReceiptTaxA405
                 ' Amount in words is built from the total text already on the receipt, so
                 ' txtTotalAmount must be set first. The words therefore use the formatted
                 ' value, not the form's raw input.
-                ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Execute(DoubleConverter.Execute(TextConverter.Invoke(Me.txtTotalAmount)))))
+                ProtectedSelfHolder040.Invoke(Me.txtAmountInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Execute(TextConverter.Invoke(Me.txtTotalAmount)))))
 
             Else
 

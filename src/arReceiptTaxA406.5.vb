@@ -56,7 +56,7 @@ Partial Public Class arReceiptTaxA406
                 ' The words are built from the formatted total text rather than the form value, so
                 ' they follow whatever the total format shows. This must run after the total is
                 ' set.
-                ProtectedSelfHolder040.Invoke(TxtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Execute(DoubleConverter.Execute(TextConverter.Invoke(TxtTotal)))))
+                ProtectedSelfHolder040.Invoke(TxtAmountInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Execute(TextConverter.Invoke(TxtTotal)))))
             Else
                 ProtectedSelfHolder040.Invoke(TxtGrossAmount, Holder045.Invoke(detailForm.TxtEmpty))
                 ProtectedSelfHolder040.Invoke(TxtDiscount, Holder045.Invoke(detailForm.TxtEmpty))

@@ -7,9 +7,9 @@ Partial Public Class arReceiptTaxA407
     End Sub
 
     ''' <summary>
-    ''' The amount written out in words (StaffRoster.AmountToWords).
+    ''' The amount written out in words (AmountToTextConverter.Invoke).
     ''' </summary>
     Private Shared Function NumberToWords(ByVal value As Double) As String
-        Return Support.StaffRoster.AmountToWords(value)
+        Return Support.AmountToTextConverter.Invoke(value)
     End Function
 End Class

@@ -78,10 +78,10 @@ Partial Public Class arReceiptTaxA408
         ' Each call takes PageMarginsReader of the same layout object, so all four settings land on the
         ' layout fetched above.
         Support.LeftMarginSetter.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270116)))
-        Support.CreditNotes.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270120)))
+        Support.RightMarginSetter.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270120)))
         Support.TopMarginSetter.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270124)))
         Support.BottomMarginSetter.Invoke(Support.PageMarginsReader.Invoke(layout), Support.InstanceHolder108.Convert(Support.ConstantTable.ReadSingle(270128)))
-        Support.ContextMenu.Invoke(layout, Support.ConstantTable.GetValue(270132))
+        Support.PageOrientationSetter.Invoke(layout, Support.ConstantTable.GetValue(270132))
 
         ' Paper size codes other than 0, 1 and 2 match no case, so the layout keeps whatever
         ' setting it already had.

@@ -61,7 +61,7 @@ Partial Public Class arReceiptTaxA408
                 Support.ProtectedSelfHolder040.Invoke(Me.TxtPaidAmount, Support.SlotHolder026.Execute(Support.DoubleConverter.Execute(Support.Holder045.Invoke(varInvoiceDetail.TxtPaidAmount)), Support.StringTable2.GetString(9062)))
                 ' The amount in words is built from the paid amount just written, so this line
                 ' must follow the previous one.
-                Support.ProtectedSelfHolder040.Invoke(Me.TxtPaidAmountText, Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.Execute(Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.TxtPaidAmount)))))
+                Support.ProtectedSelfHolder040.Invoke(Me.TxtPaidAmountText, Support.StringDateHelpers.ConvertCharacterSet(Support.AmountToTextConverter.Invoke(Support.DoubleConverter.Execute(Support.TextConverter.Invoke(Me.TxtPaidAmount)))))
             Else
                 Support.ProtectedSelfHolder040.Invoke(Me.TxtAmount, Support.Holder045.Invoke(varInvoiceDetail.TxtBlank))
                 Support.ProtectedSelfHolder040.Invoke(Me.TxtDiscount, Support.Holder045.Invoke(varInvoiceDetail.TxtBlank))

@@ -52,7 +52,7 @@ Partial Public Class arReceiptTaxA409
                 ProtectedSelfHolder040.Invoke(txtGrandTotal, SlotHolder026.Call(DoubleConverter.Call(Holder045.Invoke(recInvoiceInfo.txtGrandTotal)), StringTable2.GetString(9062)))
                 ' Words are built from the grand total text just written, so this must follow the
                 ' grand total line.
-                ProtectedSelfHolder040.Invoke(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Call(DoubleConverter.Call(TextConverter.Invoke(txtGrandTotal)))))
+                ProtectedSelfHolder040.Invoke(txtAmountInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Call(TextConverter.Invoke(txtGrandTotal)))))
             Else
                 ' With amounts hidden, each amount shows the invoice's masked text and the words
                 ' stay empty. The discount caption still shows the percent.

@@ -43,7 +43,7 @@ Partial Public Class arReceiptTaxA410
                 ProtectedSelfHolder040.Apply(Me.txtPaid, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Apply(objDetail.txtPaid)), StringTable2.GetString(9062)))
                 ' The amount in words is built from the txtPaid text set just above, so it
                 ' must follow that line.
-                ProtectedSelfHolder040.Apply(Me.txtPaidInWords, StringDateHelpers.ConvertCharacterSet(StaffRoster.Invoke(DoubleConverter.Invoke(TextConverter.Apply(Me.txtPaid)))))
+                ProtectedSelfHolder040.Apply(Me.txtPaidInWords, StringDateHelpers.ConvertCharacterSet(AmountToTextConverter.Invoke(DoubleConverter.Invoke(TextConverter.Apply(Me.txtPaid)))))
                 If BoolConverter.Apply(objDetail.chkShowNotes) Then
                     ' Notes appear only when chkShowNotes is checked. Otherwise the field is
                     ' emptied so no earlier text remains.

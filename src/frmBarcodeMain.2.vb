@@ -14,7 +14,7 @@ Partial Public Class frmBarcodeMain
     End Sub
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
-        Dim keyCode As Keys = PurchaseLedger.Invoke(e)
+        Dim keyCode As Keys = KeyCodeReader.Invoke(e)
 
         ' Select Case takes the first matching Case, so a key listed under more than one stored
         ' value follows the earliest one. A key matching the first Case does nothing; any key that
@@ -37,9 +37,9 @@ Partial Public Class frmBarcodeMain
         MaximizeBoxSetter.Invoke(Me, Support.ConstantTable.ReadInt32(4688) <> 0)
         MinimizeBoxSetter.Invoke(Me, Support.ConstantTable.ReadInt32(4692) <> 0)
         FormBorderStyleSetter.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4696), FormBorderStyle))
-        TerminalLock.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4700), DockStyle))
+        DockSetter.Invoke(Me, CType(Support.ConstantTable.ReadInt32(4700), DockStyle))
         FormNameSetter.Invoke(Me, StringTable2.GetString(6389))
-        DiscountRule.Invoke(CaptionLabel, ControlFaceColorGetter.Invoke())
+        ControlBackColorSetter.Invoke(CaptionLabel, ControlFaceColorGetter.Invoke())
 
         ' The option lists are filled first; the option states below are set only after that.
         Call FillSelectionLists()
@@ -71,26 +71,26 @@ Partial Public Class frmBarcodeMain
         For firstIndex As Integer = Support.ConstantTable.ReadInt32(4732) To Support.ConstantTable.ReadInt32(4740) Step Support.ConstantTable.ReadInt32(4736)
             ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(FirstCombo), firstIndex)
         Next
-        AppearanceHelper.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4744))
+        DropDownStyleSetter.Invoke(FirstCombo, Support.ConstantTable.ReadInt32(4744))
 
         For secondIndex As Integer = Support.ConstantTable.ReadInt32(4748) To Support.ConstantTable.ReadInt32(4756) Step Support.ConstantTable.ReadInt32(4752)
             ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(SecondCombo), secondIndex)
         Next
-        AppearanceHelper.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4760))
+        DropDownStyleSetter.Invoke(SecondCombo, Support.ConstantTable.ReadInt32(4760))
 
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(ThirdCombo), StringTable2.GetString(6523))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(ThirdCombo), StringTable2.GetString(6550))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(ThirdCombo), StringTable2.GetString(6569))
-        AppearanceHelper.Invoke(ThirdCombo, Support.ConstantTable.ReadInt32(4764))
+        DropDownStyleSetter.Invoke(ThirdCombo, Support.ConstantTable.ReadInt32(4764))
 
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(FourthCombo), StringTable2.GetString(6584))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(FourthCombo), StringTable2.GetString(6609))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(FourthCombo), StringTable2.GetString(6632))
-        AppearanceHelper.Invoke(FourthCombo, Support.ConstantTable.ReadInt32(4768))
+        DropDownStyleSetter.Invoke(FourthCombo, Support.ConstantTable.ReadInt32(4768))
 
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(BarcodeShapeCombo), StringTable2.GetString(6655))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(BarcodeShapeCombo), StringTable2.GetString(6696))
-        AppearanceHelper.Invoke(BarcodeShapeCombo, Support.ConstantTable.ReadInt32(4772))
+        DropDownStyleSetter.Invoke(BarcodeShapeCombo, Support.ConstantTable.ReadInt32(4772))
 
         ' CByte throws OverflowException if the stored value is outside 0 to 255.
         ConfigLevel = CByte(Support.ConstantTable.ReadInt32(4776))
@@ -143,7 +143,7 @@ Partial Public Class frmBarcodeMain
             ' not it succeeded. The loop above reads only the DataSet in memory.
             If DatabaseModule.Adapter IsNot Nothing Then ObjectDisposer.Invoke(DatabaseModule.Adapter)
             If DatabaseModule.Command IsNot Nothing Then ObjectDisposer.Invoke(DatabaseModule.Command)
-            ColorTheme.Invoke(DatabaseModule.Connection)
+            ConnectionCloser.Invoke(DatabaseModule.Connection)
         End Try
     End Sub
 

@@ -13,7 +13,7 @@ Partial Class frmBarcodeMain
         Dim textColumn3 As DataGridViewTextBoxColumn = TextBoxColumnFactory.Create()
         Dim doubleColumn As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn = DoubleInputColumnFactory.Create()
         Dim integerColumn As DevComponents.DotNetBar.Controls.DataGridViewIntegerInputColumn = IntegerInputColumnFactory.Create()
-        Dim buttonColumn As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn = ToolbarState.Create()
+        Dim buttonColumn As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn = ButtonColumnFactory.Create()
         Dim gridColumns As DataGridViewColumnCollection = GridColumnsGetter.Invoke(Me.DataGridViewX1)
         ' The column count and the six slot indices are read from consecutive stored values
         ' four bytes apart, matching the size of an Int32: 4996 holds the count and 5000 to
@@ -31,51 +31,51 @@ Partial Class frmBarcodeMain
         ColumnRangeAdder.Invoke(gridColumns, newColumns)
 
         ColumnNameSetter.Invoke(textColumn1, StringTable2.GetString(8966))
-        TillCounts.Invoke(textColumn1, StringTable2.GetString(8966))
+        ColumnHeaderTextSetter.Invoke(textColumn1, StringTable2.GetString(8966))
         ' Any nonzero stored value becomes True. The same rule holds for every flag read with
         ' "<> 0" below.
         ColumnVisibilitySetter.Invoke(textColumn1, ResourceReader.ReadInt32(5024) <> 0)
 
         ColumnNameSetter.Invoke(textColumn2, StringTable2.GetString(8985))
-        TillCounts.Invoke(textColumn2, StringTable2.GetString(9336))
-        OpeningBalance.Invoke(textColumn2, ResourceReader.ReadInt32(5028) <> 0)
+        ColumnHeaderTextSetter.Invoke(textColumn2, StringTable2.GetString(9336))
+        ColumnReadOnlySetter.Invoke(textColumn2, ResourceReader.ReadInt32(5028) <> 0)
 
         ColumnNameSetter.Invoke(textColumn3, StringTable2.GetString(9004))
-        TillCounts.Invoke(textColumn3, StringTable2.GetString(9357))
-        OpeningBalance.Invoke(textColumn3, ResourceReader.ReadInt32(5032) <> 0)
+        ColumnHeaderTextSetter.Invoke(textColumn3, StringTable2.GetString(9357))
+        ColumnReadOnlySetter.Invoke(textColumn3, ResourceReader.ReadInt32(5032) <> 0)
 
         ColumnNameSetter.Invoke(doubleColumn, StringTable2.GetString(9027))
-        TillCounts.Invoke(doubleColumn, StringTable2.GetString(9378))
+        ColumnHeaderTextSetter.Invoke(doubleColumn, StringTable2.GetString(9378))
         ' CType does not check that the stored number is a defined
         ' DataGridViewContentAlignment member. It is passed through as read, and the enum
         ' casts below work the same way.
-        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Invoke(doubleColumn)), CType(ResourceReader.ReadInt32(5036), DataGridViewContentAlignment))
-        CellAlignmentSetter.Invoke(MarginSetting.Invoke(doubleColumn), CType(ResourceReader.ReadInt32(5040), DataGridViewContentAlignment))
-        AuditTrail.Invoke(MarginSetting.Invoke(doubleColumn), StringTable2.GetString(9403))
-        OpeningBalance.Invoke(doubleColumn, ResourceReader.ReadInt32(5044) <> 0)
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(HeaderCellGetter.Invoke(doubleColumn)), CType(ResourceReader.ReadInt32(5036), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(ColumnCellStyleGetter.Invoke(doubleColumn), CType(ResourceReader.ReadInt32(5040), DataGridViewContentAlignment))
+        CellStyleFormatSetter.Invoke(ColumnCellStyleGetter.Invoke(doubleColumn), StringTable2.GetString(9403))
+        ColumnReadOnlySetter.Invoke(doubleColumn, ResourceReader.ReadInt32(5044) <> 0)
 
         ColumnNameSetter.Invoke(integerColumn, StringTable2.GetString(9046))
-        TillCounts.Invoke(integerColumn, StringTable2.GetString(9408))
+        ColumnHeaderTextSetter.Invoke(integerColumn, StringTable2.GetString(9408))
         ' This repeats the double column's alignment steps, but with its own stored values.
-        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(RefundQueue.Invoke(integerColumn)), CType(ResourceReader.ReadInt32(5048), DataGridViewContentAlignment))
-        CellAlignmentSetter.Invoke(MarginSetting.Invoke(integerColumn), CType(ResourceReader.ReadInt32(5052), DataGridViewContentAlignment))
-        OpeningBalance.Invoke(integerColumn, ResourceReader.ReadInt32(5056) <> 0)
+        CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(HeaderCellGetter.Invoke(integerColumn)), CType(ResourceReader.ReadInt32(5048), DataGridViewContentAlignment))
+        CellAlignmentSetter.Invoke(ColumnCellStyleGetter.Invoke(integerColumn), CType(ResourceReader.ReadInt32(5052), DataGridViewContentAlignment))
+        ColumnReadOnlySetter.Invoke(integerColumn, ResourceReader.ReadInt32(5056) <> 0)
         IntegerColumnMinimumSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5060))
-        LocaleSettings.Invoke(integerColumn, ResourceReader.ReadInt32(5064))
+        IntegerColumnMaxValueSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5064))
         IntegerColumnIncrementSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5068))
 
-        TillCounts.Invoke(buttonColumn, "")
+        ColumnHeaderTextSetter.Invoke(buttonColumn, "")
         ButtonColumnTextSetter.Invoke(buttonColumn, StringTable2.GetString(9435))
         ColumnNameSetter.Invoke(buttonColumn, StringTable2.GetString(9452))
         ButtonColumnTextUsageSetter.Invoke(buttonColumn, ResourceReader.ReadInt32(5072) <> 0)
         ColumnWidthSetter.Invoke(buttonColumn, ResourceReader.ReadInt32(5076))
-        OpeningBalance.Invoke(buttonColumn, ResourceReader.ReadInt32(5080) <> 0)
+        ColumnReadOnlySetter.Invoke(buttonColumn, ResourceReader.ReadInt32(5080) <> 0)
 
         Dim grid As DevComponents.DotNetBar.Controls.DataGridViewX = Me.DataGridViewX1
-        LedgerPosting.Invoke(grid, ResourceReader.ReadInt32(5084) <> 0)
+        RowAddFlagSetter.Invoke(grid, ResourceReader.ReadInt32(5084) <> 0)
         AllowUserToDeleteRowsSetter.Invoke(grid, ResourceReader.ReadInt32(5088) <> 0)
         AllowUserToResizeRowsSetter.Invoke(grid, ResourceReader.ReadInt32(5092) <> 0)
-        CheckHandler.Invoke(grid, ResourceReader.ReadInt32(5096) <> 0)
+        ColumnResizeFlagSetter.Invoke(grid, ResourceReader.ReadInt32(5096) <> 0)
         ColumnReorderFlagSetter.Invoke(grid, ResourceReader.ReadInt32(5100) <> 0)
         GridSelectionModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(5104), DataGridViewSelectionMode))
         DataGridViewMultiSelectSetter.Invoke(grid, ResourceReader.ReadInt32(5108) <> 0)
@@ -91,14 +91,14 @@ Partial Class frmBarcodeMain
         CellStyleBackColorSetter.Invoke(RowsDefaultCellStyleGetter.Invoke(grid), Color.Empty)
         SummaryPanel.Invoke(AlternatingRowsStyleReader.Invoke(grid), SelectedItemBackColorGetter.Create())
         CellStyleBackColorSetter.Invoke(DefaultCellStyleGetter.Invoke(grid), WhiteColorGetter.Invoke())
-        CellForeColorSetter.Invoke(DefaultCellStyleGetter.Invoke(grid), GiftWrapOptions.Create())
+        CellForeColorSetter.Invoke(DefaultCellStyleGetter.Invoke(grid), BlackColorGetter.Invoke())
         AutoSizeColumnsModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(5140), DataGridViewAutoSizeColumnsMode))
         ColumnAutoResizer.Invoke(grid)
         SummaryPanel.Invoke(RowHeadersCellStyleGetter.Invoke(grid), SelectionColorGetter.Create())
 
-        Dim cellStyle As DataGridViewCellStyle = ShiftReports.Invoke(grid)
+        Dim cellStyle As DataGridViewCellStyle = ColumnHeadersStyleGetter.Invoke(grid)
         SummaryPanel.Invoke(cellStyle, HighlightColorGetter.Create())
-        ShippingRates.Invoke(cellStyle, GiftWrapOptions.Create())
+        SelectionForeColorSetter.Invoke(cellStyle, BlackColorGetter.Invoke())
         CellStyleFontSetter.Invoke(cellStyle, FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(5144), CType(ResourceReader.ReadInt32(5148), FontStyle)))
     End Sub
 

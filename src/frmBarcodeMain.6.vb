@@ -106,7 +106,7 @@ Partial Public Class frmBarcodeMain
     End Sub
 
     Private Sub HandleKeyDownLookup(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(5264) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(5264) Then
             Dim found As Boolean = LookupBarcode(ControlTextGetter.Invoke(Txt_ScanCode))
             ' A lookup started by key-down leaves no selection behind for a later key-press to
             ' reuse.
@@ -124,7 +124,7 @@ Partial Public Class frmBarcodeMain
 
     Private Sub HandleKeyPressInput(sender As Object, e As KeyPressEventArgs) Handles txtSearch.KeyPress
         ' Nothing happens when the scan box is empty or when its text passes the numeric test.
-        Dim condition As Boolean = SlotHolder106.Execute(SelfHolder042.Execute(ControlTextGetter.Invoke(Txt_ScanCode)), "", ResourceReader.ReadInt32(5268) <> 0) = ResourceReader.ReadInt32(5272) Or DoubleConverter.Execute(SelfHolder042.Execute(SelfHolder007.Execute(ReportExporter.Invoke(ControlTextGetter.Invoke(Txt_ScanCode))))) = ResourceReader.ReadDouble(5276)
+        Dim condition As Boolean = SlotHolder106.Execute(SelfHolder042.Execute(ControlTextGetter.Invoke(Txt_ScanCode)), "", ResourceReader.ReadInt32(5268) <> 0) = ResourceReader.ReadInt32(5272) Or DoubleConverter.Execute(SelfHolder042.Execute(SelfHolder007.Execute(TextLengthReader.Invoke(ControlTextGetter.Invoke(Txt_ScanCode))))) = ResourceReader.ReadDouble(5276)
         If condition Then
         Else
             condition = InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(5284)

@@ -67,20 +67,20 @@ Partial Public Class frmBarcodeMain
                 Select Case ConfigLevel
                     Case 0
                         oBarcodeA4 = BarcodeA4ReportFactory.Invoke()
-                        DateRangePicker.Run(oBarcodeA4)
-                        BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeA4))
+                        ReportRunner.Run(oBarcodeA4)
+                        ViewerDocumentSetter.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeA4))
                     Case 1
                         oBarcodeHorseA5 = BarcodeHorseA5ReportFactory.Invoke()
-                        DateRangePicker.Run(oBarcodeHorseA5)
-                        BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeHorseA5))
+                        ReportRunner.Run(oBarcodeHorseA5)
+                        ViewerDocumentSetter.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeHorseA5))
                     Case 2
                         oBarcodeHorseA7 = BarcodeHorseA7ReportFactory.Invoke()
-                        DateRangePicker.Run(oBarcodeHorseA7)
-                        BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeHorseA7))
+                        ReportRunner.Run(oBarcodeHorseA7)
+                        ViewerDocumentSetter.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeHorseA7))
                     Case 3
                         oBarcodeElephantA7 = ElephantA7LabelFactory.Invoke()
-                        DateRangePicker.Run(oBarcodeElephantA7)
-                        BankDeposits.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeElephantA7))
+                        ReportRunner.Run(oBarcodeElephantA7)
+                        ViewerDocumentSetter.Run(arvBarcode, ReportDocumentGetter.Run(oBarcodeElephantA7))
                 End Select
             Catch ex As Exception
                 ' A failure while building a layout is only shown. Execution continues to the

@@ -115,7 +115,7 @@ Partial Public Class frmCashDetail
         Dim condition As Boolean = KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13036)
         If condition Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(13040) <> 0)
-            condition = SlotHolder106.InvokeShared(Holder045.Invoke(txtRateNew), "", ResourceReader.ReadInt32(13044) <> 0) = ResourceReader.ReadInt32(13048) Or ReportExporter.Invoke(Holder045.Invoke(txtRateNew)) = ResourceReader.ReadInt32(13052)
+            condition = SlotHolder106.InvokeShared(Holder045.Invoke(txtRateNew), "", ResourceReader.ReadInt32(13044) <> 0) = ResourceReader.ReadInt32(13048) Or TextLengthReader.Invoke(Holder045.Invoke(txtRateNew)) = ResourceReader.ReadInt32(13052)
             If condition Then SlotHolder075.Invoke(txtRateNew, SelfHolder007.InvokeShared(ResourceReader.ReadInt32(13056)))
             ' This rewrite of txtRateNew runs on every match, whether or not the reset on the line
             ' above fired.

@@ -22,7 +22,7 @@ Partial Public Class frmCashDetail
 
         While rowIndex <= lastRow
 
-            lineAmount = Support.ObjectToDoubleConverter.Invoke(Support.StockTransfers.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10920))), Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10924)))))
+            lineAmount = Support.ObjectToDoubleConverter.Invoke(Support.ObjectMultiplier.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10920))), Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10924)))))
             totalAmount += lineAmount
 
             If Support.CheckedStateReader.Invoke(chkOption) Then
@@ -30,7 +30,7 @@ Partial Public Class frmCashDetail
                 totalBase += Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10936))))
                 totalTax += Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10940))))
             Else
-                deduction = Support.ObjectToDoubleConverter.Invoke(Support.ObjectDivider.Invoke(Support.StockTransfers.Call(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10944)))), Support.ConstantTable.ReadInt32(10948)))
+                deduction = Support.ObjectToDoubleConverter.Invoke(Support.ObjectDivider.Invoke(Support.ObjectMultiplier.Invoke(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10944)))), Support.ConstantTable.ReadInt32(10948)))
                 ' The line's own cell gets its amount minus its deduction, before the base cell is
                 ' read on the next line.
                 Support.CellValueSetter.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10952)), lineAmount - deduction)
@@ -40,7 +40,7 @@ Partial Public Class frmCashDetail
 
             ' The running count is kept only as the text of txtCount. Each row reads it, adds to
             ' it and writes it back.
-            Support.SlotHolder075.Invoke(txtCount, Support.StaffRoster.Call(Support.LeadingNumberParser.Invoke(Support.Holder045.Invoke(txtCount)) + Support.MemoryPool.Call(Support.ReportSourceResolver.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10960)))))))
+            Support.SlotHolder075.Invoke(txtCount, Support.AmountToTextConverter.Invoke(Support.LeadingNumberParser.Invoke(Support.Holder045.Invoke(txtCount)) + Support.LeadingNumberReader.Invoke(Support.ObjectValueGetter.Call(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10960)))))))
 
             rowIndex = rowIndex + Support.ConstantTable.ReadInt32(10964)
 
@@ -54,7 +54,7 @@ Partial Public Class frmCashDetail
             Support.SlotHolder075.Invoke(txtTotalDeduction, Support.SlotHolder026.Call(totalDeduction, Support.StringTable2.GetString(9062)))
         End If
 
-        If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtRate), "", Support.ConstantTable.ReadInt32(10968) <> 0) = Support.ConstantTable.ReadInt32(10972) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtRate)) = Support.ConstantTable.ReadInt32(10976) Then
+        If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtRate), "", Support.ConstantTable.ReadInt32(10968) <> 0) = Support.ConstantTable.ReadInt32(10972) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtRate)) = Support.ConstantTable.ReadInt32(10976) Then
             Support.SlotHolder075.Invoke(txtRate, Support.SelfHolder007.Call(Support.ConstantTable.ReadInt32(10980)))
         End If
 

@@ -38,7 +38,7 @@ Partial Public Class frmCashDetail
         ' The starting value given to iLoop above is always replaced by this loop's own start
         ' value.
         For iLoop = ResourceReader.ReadInt32(11232) To GridRowCountReader.Invoke(Holder41.Invoke(dgvItems)) - ResourceReader.ReadInt32(11236) Step ResourceReader.ReadInt32(11280)
-            dOriginalAmount = ObjectToDoubleConverter.Invoke(StockTransfers.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11240))),
+            dOriginalAmount = ObjectToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11240))),
                                                                                                                    CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11244)))))
             ' Gross is summed before any discount, so it stays the undiscounted total whichever
             ' discount mode is active.
@@ -60,7 +60,7 @@ Partial Public Class frmCashDetail
                 ' Without per-item discounts, the discount is derived from the original amount and
                 ' a row cell. The line amount cell is set to the original amount minus that
                 ' discount.
-                dDiscountAmount = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(StockTransfers.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11264)))), ResourceReader.ReadInt32(11268)))
+                dDiscountAmount = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11264)))), ResourceReader.ReadInt32(11268)))
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11272)), dOriginalAmount - dDiscountAmount)
                 dNetPayableAmount += ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11276))))
                 ' Only this branch adds to dDiscountTotal. The other branch adds to
@@ -80,7 +80,7 @@ Partial Public Class frmCashDetail
 
         ' The percentage entry is reset when it fails either test. This must happen before the
         ' cash discount amount below reads it.
-        bFlag = SlotHolder106.Invoke(Holder045.Invoke(txtCashDiscountPercent), "", ResourceReader.ReadInt32(11284) <> 0) = ResourceReader.ReadInt32(11288) Or ReportExporter.Invoke(Holder045.Invoke(txtCashDiscountPercent)) = ResourceReader.ReadInt32(11292)
+        bFlag = SlotHolder106.Invoke(Holder045.Invoke(txtCashDiscountPercent), "", ResourceReader.ReadInt32(11284) <> 0) = ResourceReader.ReadInt32(11288) Or TextLengthReader.Invoke(Holder045.Invoke(txtCashDiscountPercent)) = ResourceReader.ReadInt32(11292)
         If bFlag Then
             SlotHolder075.Invoke(txtCashDiscountPercent, SelfHolder007.Invoke(ResourceReader.ReadInt32(11296)))
         End If

@@ -37,7 +37,7 @@ Partial Public Class frmCashDetail
         If Application.OpenForms.OfType(Of frmProduct)().Any Then frmProduct.Select()
         ' Blank input, or input whose value after both conversions equals the configured number,
         ' is ignored, and focus is not reset.
-        If Trim(txtItemCode.Text) = "" Or Val(Trim(SelfHolder007.Invoke(ReportExporter.Invoke(txtItemCode.Text)))) = ResourceReader.ReadDouble(11400) Then
+        If Trim(txtItemCode.Text) = "" Or Val(Trim(SelfHolder007.Invoke(TextLengthReader.Invoke(txtItemCode.Text)))) = ResourceReader.ReadDouble(11400) Then
         Else
             If e.KeyCode = ResourceReader.ReadInt32(11408) Then
                 ' Strings.Replace returns only the text from its Start position onward, so the
@@ -66,7 +66,7 @@ Partial Public Class frmCashDetail
 
     Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtItemCode.KeyPress
         If Application.OpenForms.OfType(Of frmProduct)().Any Then frmProduct.Select()
-        If Trim(txtItemCode.Text) = "" Or Val(Trim(SelfHolder007.Invoke(ReportExporter.Invoke(txtItemCode.Text)))) = ResourceReader.ReadDouble(11460) Then
+        If Trim(txtItemCode.Text) = "" Or Val(Trim(SelfHolder007.Invoke(TextLengthReader.Invoke(txtItemCode.Text)))) = ResourceReader.ReadDouble(11460) Then
         Else
             If AscW(e.KeyChar) = ResourceReader.ReadInt32(11468) Then
                 ' This decides whether the key character still reaches the text box.

@@ -42,7 +42,7 @@ Partial Public Class frmCashMain
         For idx As Integer = CInt(Int32ArrayMeter.GetInt32Count(liste)) - ResourceReader.ReadInt32(16368) To ResourceReader.ReadInt32(16428) Step ResourceReader.ReadInt32(16424)
             ' This per-row check can leave the whole method mid-loop. Remaining rows stay
             ' untouched, and neither the closing grid call nor the failure report runs.
-            If ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(CashGridView, FocusedRowHandleReader.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
+            If ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(CashGridView, FocusedRowHandleReader.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
             rowHandle = liste(idx)
             If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) <> ResourceReader.ReadInt32(16380) Then Continue For
             recordId = ExpiryMonitor.Apply(GridViewCellValueReader.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
@@ -62,7 +62,7 @@ Partial Public Class frmCashMain
                 While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
                     parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(16392))
                     parts(ResourceReader.ReadInt32(16396)) = StringTable2.GetString(32342)
-                    parts(ResourceReader.ReadInt32(16400)) = StaffRoster.Apply(DoubleConverter.Apply(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
+                    parts(ResourceReader.ReadInt32(16400)) = AmountToTextConverter.Invoke(DoubleConverter.Apply(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
                     parts(ResourceReader.ReadInt32(16404)) = StringTable2.GetString(32439)
                     parts(ResourceReader.ReadInt32(16408)) = SlotHolder009.Apply(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                     parts(ResourceReader.ReadInt32(16412)) = ""
@@ -82,7 +82,7 @@ Partial Public Class frmCashMain
                 End If
                 ' The grid row goes only after its database statements have run, and the count
                 ' label is then rebuilt from the grid.
-                BarcodeLabels.Invoke(CashGridView, rowHandle)
+                GridViewRowDeleter.Invoke(CashGridView, rowHandle)
                 ControlTextWriter.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(PanelRegistry.Invoke(CashGridView)), StringTable2.GetString(29550)))
                 ' This reads CountLabel's measures, so it must follow the text update above.
                 ControlLeftSetter.Invoke(CountSuffixLabel, ControlLeftReader.Invoke(CountLabel) + ControlWidthReader.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
@@ -90,7 +90,7 @@ Partial Public Class frmCashMain
                 SM = SM + ResourceReader.ReadInt32(16420)
             End If
         Next
-        SessionTimer.Invoke(CashGridView)
+        GridViewEndUpdater.Invoke(CashGridView)
         If SM > ResourceReader.ReadInt32(16432) Then
             MessageBoxPrompter.Invoke(StringTable2.GetString(34773), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(16436), MessageBoxButtons), CType(ResourceReader.ReadInt32(16440), MessageBoxIcon))
         End If

@@ -10,7 +10,7 @@ Partial Public Class frmCashMain
         If DatabaseModule.IsLocked Then
             GridBinder.Attach(GridCash, LoadCashItems(ResourceReader.ReadInt32(14516) <> 0, DatabaseModule.LongValue))
             ConfigureGridColumns()
-            LayoutSaver.Attach(Me)
+            FormLayoutRefresher.Attach(Me)
         End If
         DatabaseModule.LongValue = ResourceReader.ReadInt32(14520)
         KeyPreviewSetter.Invoke(Me, ResourceReader.ReadInt32(14524) <> 0)
@@ -23,7 +23,7 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim keyCode As System.Windows.Forms.Keys = PurchaseLedger.Attach(e)
+        Dim keyCode As System.Windows.Forms.Keys = KeyCodeReader.Invoke(e)
         ' Keys are tested in a fixed order and the first match wins. If two read values were
         ' equal, only the earlier branch would ever run.
         Dim matched As Boolean = CInt(keyCode) = ResourceReader.ReadInt32(14532)
@@ -70,7 +70,7 @@ Partial Public Class frmCashMain
         Holder043.Attach(TxtProduct)
         ' FormLoad also calls this when IsLocked is set.
         ConfigureGridColumns()
-        DiscountRule.Attach(LabelX1, ControlFaceColorGetter.Invoke())
+        ControlBackColorSetter.Invoke(LabelX1, ControlFaceColorGetter.Invoke())
     End Sub
 
 End Class

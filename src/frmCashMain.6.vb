@@ -9,7 +9,7 @@ Partial Public Class frmCashMain
         ' The same refresh-then-clear pair opens RefreshAndSaveCash, so both paths start the view
         ' from the same state before summaries are added.
         GridRefresher.Invoke(grvGrupoProduct)
-        CostCenters.Invoke(QuantityRounder.Invoke(grvGrupoProduct))
+        ListClearer.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct))
         FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15480) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15484))
 
@@ -20,19 +20,19 @@ Partial Public Class frmCashMain
         firstColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(18436))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), ResourceReader.ReadInt32(15488))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), StringTable2.GetString(31600))
-        Dim firstGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
+        Dim firstGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
 
         secondColumn = GridColumnFactory.Invoke()
         secondColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27700))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), ResourceReader.ReadInt32(15496))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), StringTable2.GetString(31518))
-        Dim secondGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
+        Dim secondGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
 
         Dim thirdColumn As GridColumn = GridColumnFactory.Invoke()
         thirdColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(17092))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), ResourceReader.ReadInt32(15504))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), StringTable2.GetString(31559))
-        Dim thirdGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
+        Dim thirdGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
     End Sub
 
     Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles btnClose.Click
@@ -45,15 +45,15 @@ Partial Public Class frmCashMain
     Private Sub ShowCashDetail()
         ' An already open cash detail form is reused and only has its flag updated; attaching it
         ' to the main window and the other setup calls run only for a new form.
-        If ReminderQueue.InvokeStatic().OfType(Of frmCashDetail)().Any() Then
+        If OpenFormsGetter.Invoke().OfType(Of frmCashDetail)().Any() Then
             Dim detail As frmCashDetail = ReportContext.ActiveDocument.CashDetail
             KeyPreviewSetter.Invoke(detail, ResourceReader.ReadInt32(15512) <> 0)
             CashDetailFormHolder.Form = detail
         Else
             Dim frm As frmCashDetail = ReportContext.ActiveDocument.CashDetail
-            AboutBox.Invoke(frm, ReportContext.ActiveDocument.MainWindow)
+            MdiParentSetter.Invoke(frm, ReportContext.ActiveDocument.MainWindow)
             KeyPreviewSetter.Invoke(frm, ResourceReader.ReadInt32(15516) <> 0)
-            TerminalLock.Invoke(frm, ResourceReader.ReadInt32(15520))
+            DockSetter.Invoke(frm, ResourceReader.ReadInt32(15520))
             WindowShower.Invoke(frm)
             CashDetailFormHolder.Form = frm
         End If
@@ -103,7 +103,7 @@ Partial Public Class frmCashMain
         If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
         Else
             Try
-                _lastRecordCount = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grvGrupoProduct, FocusedRowHandleReader.Invoke(grvGrupoProduct), CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27322)))))
+                _lastRecordCount = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(grvGrupoProduct, FocusedRowHandleReader.Invoke(grvGrupoProduct), CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27322)))))
                 ' Or, not OrElse, so both operands are always evaluated.
                 If NothingChecker.InvokeStatic(_lastRecordCount) Or If(_lastRecordCount > ResourceReader.ReadInt32(15576), 1, 0) = ResourceReader.ReadInt32(15580) Then
                     Return
@@ -158,7 +158,7 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
-        If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(15668) Then
+        If KeyCodeReader.Invoke(e) = ResourceReader.ReadInt32(15668) Then
             HandleBlankEvent(sender, e)
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(15672) <> 0)
         End If
@@ -166,7 +166,7 @@ Partial Public Class frmCashMain
 
     Private Sub RefreshAndSaveCash(sender As Object, e As EventArgs) Handles itemSave.Click
         GridRefresher.Invoke(grvGrupoProduct)
-        CostCenters.Invoke(QuantityRounder.Invoke(grvGrupoProduct))
+        ListClearer.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct))
         ' This always loads the cash items path, whatever the state of chkGroup.
         GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15676) <> 0, ResourceReader.ReadInt32(15680)))
         ConfigureGridColumns()

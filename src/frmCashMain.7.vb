@@ -23,7 +23,7 @@ Partial Public Class frmCashMain
             If bFlag Then Exit Sub
 
             GridRefresher.Invoke(grdViewLoadBook)
-            CostCenters.Invoke(QuantityRounder.Invoke(grdViewLoadBook))
+            ListClearer.Invoke(GroupSummaryGetter.Invoke(grdViewLoadBook))
             ' Both calls act on the same column, which the first summary item names as well.
             GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15700))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15704) <> 0)
@@ -33,7 +33,7 @@ Partial Public Class frmCashMain
             SummaryFieldNameSetter.Invoke(firstItem, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(firstItem, CType(ResourceReader.ReadInt32(15712), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(firstItem, StringTable2.GetString(31885))
-            Dim firstIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), firstItem)
+            Dim firstIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewLoadBook), firstItem)
 
             secondItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(secondItem, StringTable2.GetString(27584))
@@ -42,7 +42,7 @@ Partial Public Class frmCashMain
             ' Only the second item is also tied to a column object; the first gets its column by
             ' name alone.
             GroupFooterColumnSetter.Invoke(secondItem, CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27584)))
-            Dim secondIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewLoadBook), secondItem)
+            Dim secondIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewLoadBook), secondItem)
         End If
     End Sub
 
@@ -74,8 +74,8 @@ Partial Public Class frmCashMain
                 Try
                     ' The id and the close date are read from the same grid row, so the date in
                     ' the prompt matches the records that get updated.
-                    nSqlId = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27322)))))
-                    sCloseDate = SelfHolder134.Invoke(CriteriaBuilder.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17092))))
+                    nSqlId = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27322)))))
+                    sCloseDate = SelfHolder134.Invoke(RowCellValueReader.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook), CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(17092))))
                     cd = CByte(DefaultButtonMessageBoxShower.Invoke(DayHolder.Run(StringTable2.GetString(32113), sCloseDate), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(15736), MessageBoxButtons), CType(ResourceReader.ReadInt32(15740), MessageBoxIcon), CType(ResourceReader.ReadInt32(15744), MessageBoxDefaultButton)))
                     bFlag = (cd = ResourceReader.ReadInt32(15748))
                     ' Nothing is written unless the answer to the close prompt matches the
@@ -98,7 +98,7 @@ Partial Public Class frmCashMain
                         While DataReaderAdvancer.Invoke(DatabaseModule.Reader)
                             sNewCmm = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(15756))
                             sNewCmm(ResourceReader.ReadInt32(15760)) = StringTable2.GetString(32342)
-                            sNewCmm(ResourceReader.ReadInt32(15764)) = StaffRoster.Run(DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
+                            sNewCmm(ResourceReader.ReadInt32(15764)) = AmountToTextConverter.Invoke(DoubleConverter.Run(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
                             sNewCmm(ResourceReader.ReadInt32(15768)) = StringTable2.GetString(32439)
                             sNewCmm(ResourceReader.ReadInt32(15772)) = SlotHolder009.Run(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                             ' The last slot is left empty before the parts are joined into one
@@ -121,16 +121,16 @@ Partial Public Class frmCashMain
                             Dim bDone As Boolean = SqlStatementRunner.Invoke(_dataBase, sQuery)
                             Dim rsDone As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
                         End If
-                        BarcodeLabels.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook))
+                        GridViewRowDeleter.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook))
                         ControlTextWriter.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(PanelRegistry.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
                         ' picStatus is placed from two values read off lblStatus plus a fixed
                         ' offset, so this must run after the label text is set.
                         ControlLeftSetter.Invoke(picStatus, ControlLeftReader.Invoke(lblStatus) + ControlWidthReader.Invoke(lblStatus) + ResourceReader.ReadInt32(15780))
                     End If
                 Catch exc As Exception
-                    NavigationBar.Run(exc)
+                    ProjectErrorSetter.Invoke(exc)
                     ex = exc
-                    FilterPanel.Run()
+                    ErrorClearer.Invoke()
                 End Try
             End If
         End If

@@ -47,7 +47,7 @@ Partial Public Class frmCashToInvoice
     Private Sub ShowInvoiceDetail()
         ' Only one invoice detail screen is used; if one already exists, it is reused and this
         ' form stays open.
-        If CType(Support.ReminderQueue.Call(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
+        If CType(Support.OpenFormsGetter.Invoke(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
             Dim detailForm As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
             Dim answer As DialogResult = Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(38666), "", CType(Support.ConstantTable.ReadInt32(18440), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18444), MessageBoxIcon))
             Support.KeyPreviewSetter.Invoke(detailForm, Support.ConstantTable.ReadInt32(18448) <> 0)
@@ -59,9 +59,9 @@ Partial Public Class frmCashToInvoice
             Support.PendingEventsProcessor.Execute()
             Support.FormCloser.Invoke(Me)
             Dim newForm As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
-            Support.AboutBox.Invoke(newForm, Support.ReportContext.ActiveDocument.MainForm)
+            Support.MdiParentSetter.Invoke(newForm, Support.ReportContext.ActiveDocument.MainForm)
             Support.KeyPreviewSetter.Invoke(newForm, Support.ConstantTable.ReadInt32(18452) <> 0)
-            Support.TerminalLock.Invoke(newForm, CType(Support.ConstantTable.ReadInt32(18456), DockStyle))
+            Support.DockSetter.Invoke(newForm, CType(Support.ConstantTable.ReadInt32(18456), DockStyle))
             Support.WindowShower.Invoke(newForm)
             newForm = Support.InvoiceDetailFormHolder.EmptyInvoice
         End If
@@ -79,7 +79,7 @@ Partial Public Class frmCashToInvoice
         ' nothing.
         If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
         Else
-            ConvertCashToInvoice(Support.ReportSourceResolver.Call(sender), e)
+            ConvertCashToInvoice(Support.ObjectValueGetter.Call(sender), e)
         End If
     End Sub
 
@@ -105,8 +105,8 @@ Partial Public Class frmCashToInvoice
     End Sub
 
     Private Sub HandleEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SplitsView.KeyDown
-        If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(18536) Then
-            ConvertCashToInvoice(Support.ReportSourceResolver.Call(sender), e)
+        If CInt(Support.KeyCodeReader.Invoke(e)) = Support.ConstantTable.ReadInt32(18536) Then
+            ConvertCashToInvoice(Support.ObjectValueGetter.Call(sender), e)
             ' The key event is marked only after the conversion call returns.
             Support.KeyHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(18540) <> 0)
         End If
@@ -118,10 +118,10 @@ Partial Public Class frmCashToInvoice
             Support.GridRefresher.Invoke(SplitsView)
             ' Runs on the same summary collection that receives new items below, before anything
             ' is added.
-            Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(SplitsView))
+            Support.ListClearer.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView))
             ' Both check boxes are set in every path, so the two options are applied together.
-            Support.ExtraCharges.Invoke(chkGroupFooter, Support.ConstantTable.ReadInt32(18548) <> 0)
-            Support.ExtraCharges.Invoke(chkDetailFooter, Support.ConstantTable.ReadInt32(18552) <> 0)
+            Support.EnabledStateSetter.Invoke(chkGroupFooter, Support.ConstantTable.ReadInt32(18548) <> 0)
+            Support.EnabledStateSetter.Invoke(chkDetailFooter, Support.ConstantTable.ReadInt32(18552) <> 0)
             Support.ReceiptPrinter2.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18556) <> 0)
         End If
     End Sub
@@ -130,9 +130,9 @@ Partial Public Class frmCashToInvoice
         If Support.PanelRegistry.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18560) Then
         Else
             Support.GridRefresher.Invoke(SplitsView)
-            Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(SplitsView))
-            Support.ExtraCharges.Invoke(chkGroupFooter, Support.ConstantTable.ReadInt32(18564) <> 0)
-            Support.ExtraCharges.Invoke(chkDetailFooter, Support.ConstantTable.ReadInt32(18568) <> 0)
+            Support.ListClearer.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView))
+            Support.EnabledStateSetter.Invoke(chkGroupFooter, Support.ConstantTable.ReadInt32(18564) <> 0)
+            Support.EnabledStateSetter.Invoke(chkDetailFooter, Support.ConstantTable.ReadInt32(18568) <> 0)
             Support.GroupIndexSetter.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18572))
             Support.ReceiptPrinter2.Invoke(Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(17178)), Support.ConstantTable.ReadInt32(18576) <> 0)
             ' The footer mode is set before the items are added.
@@ -141,14 +141,14 @@ Partial Public Class frmCashToInvoice
             Dim firstItem As GridGroupSummaryItem = Support.GroupSummaryItemFactory.Invoke()
             Support.SummaryFieldNameSetter.Invoke(firstItem, Support.StringTable2.GetString(17178))
             Support.SummaryTypeSetter.Invoke(firstItem, CType(Support.ConstantTable.ReadInt32(18584), SummaryItemType))
-            Dim firstIndex As Integer = Support.GroupSummaryItemAdder.Invoke(Support.QuantityRounder.Invoke(SplitsView), firstItem)
+            Dim firstIndex As Integer = Support.GroupSummaryItemAdder.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView), firstItem)
             Dim secondItem As GridGroupSummaryItem = Support.GroupSummaryItemFactory.Invoke()
             Support.SummaryFieldNameSetter.Invoke(secondItem, Support.StringTable2.GetString(27584))
             Support.SummaryTypeSetter.Invoke(secondItem, CType(Support.ConstantTable.ReadInt32(18588), SummaryItemType))
             ' Only the second item gets a display format and is tied to its own column.
             Support.SummaryDisplayFormatSetter.Invoke(secondItem, Support.StringTable2.GetString(31930))
             Support.GroupFooterColumnSetter.Invoke(secondItem, Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(27584)))
-            Dim secondIndex As Integer = Support.GroupSummaryItemAdder.Invoke(Support.QuantityRounder.Invoke(SplitsView), secondItem)
+            Dim secondIndex As Integer = Support.GroupSummaryItemAdder.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView), secondItem)
         End If
     End Sub
 End Class

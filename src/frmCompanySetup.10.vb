@@ -34,7 +34,7 @@ Partial Public Class frmCompanySetup
     Private Sub OnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' The key code is compared with a stored constant. On a match the event receives a fixed
         ' flag, and SlotHolder130 runs with the same string the field handlers use.
-        If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ResourceReader.ReadInt32(31752) Then
+        If CInt(Support.KeyCodeReader.Invoke(e)) = Support.ResourceReader.ReadInt32(31752) Then
             Support.SuppressKeyPressSetter.Invoke(e, Support.ResourceReader.ReadInt32(31756) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         End If
@@ -120,14 +120,14 @@ Partial Public Class frmCompanySetup
 
 #Region "LogoImage part"
     Private Sub OnBrowseImageClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        Dim dialog As OpenFileDialog = Support.CodeGenerator.Run()
+        Dim dialog As OpenFileDialog = Support.OpenFileDialogFactory.Run()
         Dim logoImage As System.Drawing.Image
         Dim fileInfo As FileInfo
         Support.DialogFileNameSetter.Invoke(dialog, Support.DatabaseModule.MessageText)
         Support.FileDialogTitleSetter.Invoke(dialog, Support.StringTable2.GetString(62890))
-        Support.ReorderRules.Invoke(dialog, Support.StringTable2.GetString(62917))
+        Support.FileDialogFilterSetter.Invoke(dialog, Support.StringTable2.GetString(62917))
         Support.FileDialogFilterIndexSetter.Invoke(dialog, Support.ResourceReader.ReadInt32(31824))
-        Support.ReportFilter.Invoke(dialog, Support.ResourceReader.ReadInt32(31828) <> 0)
+        Support.RestoreDirectorySetter.Invoke(dialog, Support.ResourceReader.ReadInt32(31828) <> 0)
         Dim messageParts As String()
         ' Nothing changes unless the dialog result equals the stored constant.
         If CInt(Support.DialogShower.Invoke(dialog)) = Support.ResourceReader.ReadInt32(31832) Then
@@ -178,12 +178,12 @@ Partial Public Class frmCompanySetup
                 _imagePath = _previousImagePath
                 Exit Sub
             End If
-            Support.ControlLookup.Invoke(Me.picLogo, logoImage)
+            Support.PictureImageSetter.Invoke(Me.picLogo, logoImage)
         End If
     End Sub
 
     Private Sub OnClearImageClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteImg.Click
-        Support.ControlLookup.Invoke(Me.picLogo, Support.SelfHolder013.Run(Support.DayHolder.Run(Support.DatabaseModule.MessageText, Support.StringTable2.GetString(61446))))
+        Support.PictureImageSetter.Invoke(Me.picLogo, Support.SelfHolder013.Run(Support.DayHolder.Run(Support.DatabaseModule.MessageText, Support.StringTable2.GetString(61446))))
         ' This is emptied after the replacement picture is loaded. _previousImagePath keeps its
         ' value, so a later rejected browse restores that path, not the cleared one.
         _imagePath = ""

@@ -9,13 +9,13 @@ Partial Public Class frmCustomer
     ''' with a configured value, so each may match or oppose it depending on that value.
     ''' </summary>
     Private Sub SetControlsEnabled(ByVal enabled As Boolean)
-        ExtraCharges.Invoke(btnAdd, enabled)
-        ExtraCharges.Invoke(btnEdit, enabled)
-        ExtraCharges.Invoke(btnSAVE, If(enabled, 1, 0) = ConstantTable.GetValue(38816))
-        ExtraCharges.Invoke(btnSAVE_CLOSE, If(enabled, 1, 0) = ConstantTable.GetValue(38820))
-        ExtraCharges.Invoke(btnCANCEL, If(enabled, 1, 0) = ConstantTable.GetValue(38824))
-        ExtraCharges.Invoke(btnRESET, If(enabled, 1, 0) = ConstantTable.GetValue(38828))
-        ExtraCharges.Invoke(btnMore, If(enabled, 1, 0) = ConstantTable.GetValue(38832))
+        EnabledStateSetter.Invoke(btnAdd, enabled)
+        EnabledStateSetter.Invoke(btnEdit, enabled)
+        EnabledStateSetter.Invoke(btnSAVE, If(enabled, 1, 0) = ConstantTable.GetValue(38816))
+        EnabledStateSetter.Invoke(btnSAVE_CLOSE, If(enabled, 1, 0) = ConstantTable.GetValue(38820))
+        EnabledStateSetter.Invoke(btnCANCEL, If(enabled, 1, 0) = ConstantTable.GetValue(38824))
+        EnabledStateSetter.Invoke(btnRESET, If(enabled, 1, 0) = ConstantTable.GetValue(38828))
+        EnabledStateSetter.Invoke(btnMore, If(enabled, 1, 0) = ConstantTable.GetValue(38832))
 
         ' Only this branch clears the entry fields. The other branch leaves entered values in
         ' place and changes only control flags.
@@ -50,7 +50,7 @@ Partial Public Class frmCustomer
             Holder029.Invoke(ctlCU_OPENING, ConstantTable.GetValue(38888) <> 0)
             ' The opening balance field gets this appearance call only here; the other branch
             ' leaves its appearance unchanged.
-            AppearanceHelper.Invoke(ctlCU_OPENING, ConstantTable.GetValue(38892))
+            DropDownStyleSetter.Invoke(ctlCU_OPENING, ConstantTable.GetValue(38892))
             Holder029.Invoke(ctlPARENT_CUSTOMER, ConstantTable.GetValue(38896) <> 0)
             Holder029.Invoke(ctlCO_REMARKS, ConstantTable.GetValue(38900) <> 0)
             Holder029.Invoke(ctlCO_LOGO, ConstantTable.GetValue(38904) <> 0)
@@ -141,7 +141,7 @@ Partial Public Class frmCustomer
                 SetControlsEnabled(ConstantTable.GetValue(39060) <> 0)
                 Holder029.Invoke(btnDELETE, ConstantTable.GetValue(39064) <> 0)
                 ControlVisibilitySetter.Invoke(btnDELETE, ConstantTable.GetValue(39068) <> 0)
-                BarcodeLabels.Invoke(gvCustomer, FocusedRowHandleReader.Invoke(gvCustomer))
+                GridViewRowDeleter.Invoke(gvCustomer, FocusedRowHandleReader.Invoke(gvCustomer))
             End If
         End If
     End Sub
@@ -151,7 +151,7 @@ Partial Public Class frmCustomer
         Else
             Holder043.Invoke(grdCustomer)
             ' The handler runs before the controls switch to the editing state.
-            HandleCustomerSave(ReportSourceResolver.Execute(sender), e)
+            HandleCustomerSave(ObjectValueGetter.Execute(sender), e)
             SetControlsEnabled(ConstantTable.GetValue(39076) <> 0)
             Holder029.Invoke(btnDELETE, ConstantTable.GetValue(39080) <> 0)
             ControlVisibilitySetter.Invoke(btnDELETE, ConstantTable.GetValue(39084) <> 0)

@@ -58,11 +58,11 @@ Partial Public Class frmCustomer
                     ' Every field reads from the same row of dtCustomer, each by its own
                     ' column name.
                     SlotHolder075.Invoke(txtId, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37072)), StringTable2.GetString(14163)))))
-                    ValueAssigner.Invoke(txtId, Holder045.Invoke(txtId))
+                    ControlTagSetter.Invoke(txtId, Holder045.Invoke(txtId))
                     SlotHolder075.Invoke(txtNameEngl, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37076)), StringTable2.GetString(32563)))))
-                    ValueAssigner.Invoke(txtNameEngl, Holder045.Invoke(txtNameEngl))
+                    ControlTagSetter.Invoke(txtNameEngl, Holder045.Invoke(txtNameEngl))
                     SlotHolder075.Invoke(txtNameArab, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37080)), StringTable2.GetString(27406)))))
-                    ValueAssigner.Invoke(txtNameArab, Holder045.Invoke(txtNameArab))
+                    ControlTagSetter.Invoke(txtNameArab, Holder045.Invoke(txtNameArab))
                     SlotHolder075.Invoke(txtDetail1, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37084)), StringTable2.GetString(32635)))))
                     SlotHolder075.Invoke(txtDetail2, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37088)), StringTable2.GetString(53461)))))
                     SlotHolder075.Invoke(txtDetail3, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37092)), StringTable2.GetString(53476)))))
@@ -72,7 +72,7 @@ Partial Public Class frmCustomer
                     ' the same one passed here as the loader's second name.
                     ComboBoxLoader.Invoke(_comboBoxData, cboGroup, StringTable2.GetString(53489), StringTable2.GetString(53512), StringTable2.GetString(53537))
                     ComboBoxTextSetter.Invoke(cboGroup, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37096)), StringTable2.GetString(53512)))))
-                    ValueAssigner.Invoke(cboGroup, LateBoundTextReader.Invoke(cboGroup))
+                    ControlTagSetter.Invoke(cboGroup, LateBoundTextReader.Invoke(cboGroup))
 
                     SlotHolder075.Invoke(txtDetail4, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37100)), StringTable2.GetString(53573)))))
                     SlotHolder075.Invoke(txtDetail5, DayHolder.Execute("", SelfHolder134.Invoke(InstanceHolder022.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dtCustomer), ResourceReader.ReadInt32(37104)), StringTable2.GetString(53590)))))

@@ -12,7 +12,7 @@ Partial Public Class frmEmployee
             MaximizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41608) <> 0)
             ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41612) <> 0)
         Else
-            TerminalLock.Apply(Me, CType(ResourceReader.ReadInt32(41616), DockStyle))
+            DockSetter.Invoke(Me, CType(ResourceReader.ReadInt32(41616), DockStyle))
             FormBorderStyleSetter.Invoke(Me, CType(ResourceReader.ReadInt32(41620), FormBorderStyle))
             VisibleFlagSetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41624) <> 0)
             ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41628) <> 0)
@@ -21,7 +21,7 @@ Partial Public Class frmEmployee
         End If
         ControlTextWriter.Invoke(Me.lblActive, "")
         Me.SetControlsEnabled(ResourceReader.ReadInt32(41640) <> 0)
-        DiscountRule.Apply(Me.pnlHeader, ControlFaceColorGetter.Invoke())
+        ControlBackColorSetter.Invoke(Me.pnlHeader, ControlFaceColorGetter.Invoke())
     End Sub
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ObjectDisposer.Invoke(Me) : FormRedrawer.Invoke(Me)
@@ -67,11 +67,11 @@ Partial Public Class frmEmployee
             DatabaseModule.Command = ConnectionCommandFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
             Reader = CommandReaderExecutor.Invoke(DatabaseModule.Command)
             Dta = DataTableFactory.Invoke()
-            PasswordPolicy.Apply(Dta, Reader)
+            DataTableLoader.Apply(Dta, Reader)
             GridBinder.Apply(Me.gridEmployees, Dta)
             Dim CountLabel As Label = Me.lblActive
             Dim CountPrefix As String = StringTable2.GetString(29531)
-            RowCount = DiscountRules.Apply(CommentHolder.Apply(Dta))
+            RowCount = DataRowCountReader.Apply(CommentHolder.Apply(Dta))
             ControlTextWriter.Invoke(CountLabel, InstanceHolder095.Invoke(CountPrefix, ValueFormatter.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             ResourceDisposer.Invoke(Dta)
             GridView1 = Me.EmployeeView
@@ -87,7 +87,7 @@ Partial Public Class frmEmployee
             GridView1 = SharedGridViewHolder.Grid
         Catch ex As Exception
             If Reader IsNot Nothing AndAlso Not Reader.IsClosed Then ReaderCloser.Invoke(Reader)
-            Dim AnswerData As System.Windows.Forms.DialogResult = CashDrawerLog.Invoke(ExceptionMessageReader.Invoke(ex))
+            Dim AnswerData As System.Windows.Forms.DialogResult = MessageShower.Invoke(ExceptionMessageReader.Invoke(ex))
         End Try
         TextResetter.Invoke(Me.ucCl1)
     End Sub

@@ -12,21 +12,21 @@ Partial Class frmEmployee
         ' Every flag here is stored as an Int32, and any nonzero value means True. The offsets
         ' step by four, one 4-byte value each, so adding or removing a setting shifts every later
         ' offset.
-        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(target), ResourceReader.ReadInt32(41860) <> 0)
+        ColumnAutoWidthSetter.Invoke(ViewOptionsReader.Invoke(target), ResourceReader.ReadInt32(41860) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(target), ResourceReader.ReadInt32(41864) <> 0)
         FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(target), ResourceReader.ReadInt32(41868) <> 0)
-        TableOrders.Invoke(MenuOptionsReader.Invoke(target), ResourceReader.ReadInt32(41872) <> 0)
+        ColumnMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(target), ResourceReader.ReadInt32(41872) <> 0)
         target = SharedGridViewHolder.Grid
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Me.gvEmployee
         ' The stored integer is cast to FontStyle flags, so it can combine several styles.
         Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41876), CType(ResourceReader.ReadInt32(41880), FontStyle)))
-        AutoWidthSetter.Invoke(view, ResourceReader.ReadInt32(41884))
-        ImportReader.Invoke(view, ResourceReader.ReadInt32(41888))
+        IndicatorWidthSetter.Invoke(view, ResourceReader.ReadInt32(41884))
+        GridViewRowHeightSetter.Invoke(view, ResourceReader.ReadInt32(41888))
         Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41892), CType(ResourceReader.ReadInt32(41896), FontStyle)))
         Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41900), CType(ResourceReader.ReadInt32(41904), FontStyle)))
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41908)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41912)))
-        Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41916)))
+        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41916)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41920) <> 0)
         ' CType does not check the integer against WordWrap, so an undefined number is set without
         ' any error.
@@ -36,7 +36,7 @@ Partial Class frmEmployee
         HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(view), CType(ResourceReader.ReadInt32(41932), DevExpress.Utils.DefaultBoolean))
         RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(41936) <> 0)
         FocusRectStyleSetter.Invoke(view, CType(ResourceReader.ReadInt32(41940), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
-        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(41944) <> 0)
+        UseFontSetter.Invoke(AppearanceOptionsReader.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(41944) <> 0)
         FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(view), ResourceReader.ReadInt32(41948) <> 0)
         FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41952) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(view), CType(ResourceReader.ReadInt32(41956), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))

@@ -25,43 +25,43 @@ Partial Public Class frmEmployee
     ''' </summary>
     Private Sub ConfigureGridColumns()
         Dim column As GridColumn = GridColumnFactory.Invoke()
-        CostCenters.Invoke(UnitHolder.Invoke(Me.gvEmployee))
+        ListClearer.Invoke(UnitHolder.Invoke(Me.gvEmployee))
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11660))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11660))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(11660))
         ' CType from Integer to an enum does not check the value, so an undefined number reaches
         ' the column unchanged rather than failing here. The same holds for the HorzAlignment,
         ' WordWrap, DefaultBoolean, DrawFocusRectStyle and GroupFooterShowMode casts below.
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41960), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41960), DevExpress.Data.UnboundColumnType))
         Dim index1 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ' Any nonzero stored value turns the flag on; only zero gives False.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41964) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77712))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77712))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77712))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(43537))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41968), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41968), DevExpress.Data.UnboundColumnType))
         Dim index2 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41972) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11681))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11681))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(11681))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(75849))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41976), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41976), DevExpress.Data.UnboundColumnType))
         Dim index3 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41980) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77570))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77570))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77570))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(75912))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41984), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41984), DevExpress.Data.UnboundColumnType))
         Dim index4 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41988) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77595))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77595))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77595))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(77733))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(41992), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41992), DevExpress.Data.UnboundColumnType))
         ' Only this column and the next one set horizontal alignment, once through CellAppearanceGetter and
         ' once through HeaderAppearanceGetter. The other columns keep their default alignment.
         HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(41996), HorzAlignment))
@@ -69,10 +69,10 @@ Partial Public Class frmEmployee
         Dim index5 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(42004) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77608))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77608))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77608))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(77619))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(42008), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(42008), DevExpress.Data.UnboundColumnType))
         HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(42012), HorzAlignment))
         HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(42016), HorzAlignment))
         Dim index6 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
@@ -83,10 +83,10 @@ Partial Public Class frmEmployee
         Dim mainView As GridView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(Me.gcEmployee))
         DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42024)))
         Dim view As GridView = mainView
-        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(42028) <> 0)
+        ColumnAutoWidthSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(42028) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(42032) <> 0)
         FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(42036) <> 0)
-        TableOrders.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(42040) <> 0)
+        ColumnMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(42040) <> 0)
         view = SharedGridViewHolder.Grid
 
         Dim gridView As GridView = Me.gvEmployee
@@ -94,15 +94,15 @@ Partial Public Class frmEmployee
         ' sets the typeface of the whole list. Sizes come from ReadSingle and styles from
         ' ReadInt32.
         Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42044), CType(ResourceReader.ReadInt32(42048), FontStyle)))
-        AutoWidthSetter.Invoke(gridView, ResourceReader.ReadInt32(42052))
-        ImportReader.Invoke(gridView, ResourceReader.ReadInt32(42056))
+        IndicatorWidthSetter.Invoke(gridView, ResourceReader.ReadInt32(42052))
+        GridViewRowHeightSetter.Invoke(gridView, ResourceReader.ReadInt32(42056))
         Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42060), CType(ResourceReader.ReadInt32(42064), FontStyle)))
         Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42068), CType(ResourceReader.ReadInt32(42072), FontStyle)))
         ' SharedHolder015 is given only a family and a size, with no style argument, unlike the
         ' FontFactory calls above.
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42076)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42080)))
-        Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42084)))
+        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42084)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42088) <> 0)
         WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), CType(ResourceReader.ReadInt32(42092), WordWrap))
         ' DefaultBoolean.Default leaves the choice to the inherited setting instead of forcing
@@ -111,7 +111,7 @@ Partial Public Class frmEmployee
         HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(gridView), CType(ResourceReader.ReadInt32(42100), DefaultBoolean))
         RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(gridView), ResourceReader.ReadInt32(42104) <> 0)
         FocusRectStyleSetter.Invoke(gridView, CType(ResourceReader.ReadInt32(42108), DrawFocusRectStyle))
-        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), ResourceReader.ReadInt32(42112) <> 0)
+        UseFontSetter.Invoke(AppearanceOptionsReader.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), ResourceReader.ReadInt32(42112) <> 0)
         FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(gridView), ResourceReader.ReadInt32(42116) <> 0)
         FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42120) <> 0)
         GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gridView), CType(ResourceReader.ReadInt32(42124), GroupFooterShowMode))

@@ -36,9 +36,9 @@ Partial Public Class frmEmployee
             lstrInstructions(ResourceReader.ReadInt32(42288)) = StringTable2.GetString(22676)
             lstrInstructions(ResourceReader.ReadInt32(42292)) = CStr(Holder045.Invoke(txtAddress)).Replace("'", "''")
             lstrInstructions(ResourceReader.ReadInt32(42296)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42300)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cboDepartment, StringTable2.GetString(78546), StringTable2.GetString(77570), StringTable2.GetString(78569)))
+            lstrInstructions(ResourceReader.ReadInt32(42300)) = SelfHolder007.InvokeStatic(ComboBoxKeyReader.Invoke(_comboBoxData, cboDepartment, StringTable2.GetString(78546), StringTable2.GetString(77570), StringTable2.GetString(78569)))
             lstrInstructions(ResourceReader.ReadInt32(42304)) = StringTable2.GetString(22676)
-            lstrInstructions(ResourceReader.ReadInt32(42308)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cboDesignation, StringTable2.GetString(78590), StringTable2.GetString(77640), StringTable2.GetString(78617)))
+            lstrInstructions(ResourceReader.ReadInt32(42308)) = SelfHolder007.InvokeStatic(ComboBoxKeyReader.Invoke(_comboBoxData, cboDesignation, StringTable2.GetString(78590), StringTable2.GetString(77640), StringTable2.GetString(78617)))
             lstrInstructions(ResourceReader.ReadInt32(42312)) = StringTable2.GetString(22676)
             lstrInstructions(ResourceReader.ReadInt32(42316)) = CStr(Holder045.Invoke(txtPhone)).Replace("'", "''")
             lstrInstructions(ResourceReader.ReadInt32(42320)) = StringTable2.GetString(22676)
@@ -63,9 +63,9 @@ Partial Public Class frmEmployee
             lstrInstructions(ResourceReader.ReadInt32(42384)) = StringTable2.GetString(79471)
             lstrInstructions(ResourceReader.ReadInt32(42388)) = CStr(Holder045.Invoke(txtAddress)).Replace("'", "''")
             lstrInstructions(ResourceReader.ReadInt32(42392)) = StringTable2.GetString(79512)
-            lstrInstructions(ResourceReader.ReadInt32(42396)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cboDepartment, StringTable2.GetString(78546), StringTable2.GetString(77570), StringTable2.GetString(78569)))
+            lstrInstructions(ResourceReader.ReadInt32(42396)) = SelfHolder007.InvokeStatic(ComboBoxKeyReader.Invoke(_comboBoxData, cboDepartment, StringTable2.GetString(78546), StringTable2.GetString(77570), StringTable2.GetString(78569)))
             lstrInstructions(ResourceReader.ReadInt32(42400)) = StringTable2.GetString(79547)
-            lstrInstructions(ResourceReader.ReadInt32(42404)) = SelfHolder007.InvokeStatic(TabController.Invoke(_comboBoxData, cboDesignation, StringTable2.GetString(78590), StringTable2.GetString(77640), StringTable2.GetString(78617)))
+            lstrInstructions(ResourceReader.ReadInt32(42404)) = SelfHolder007.InvokeStatic(ComboBoxKeyReader.Invoke(_comboBoxData, cboDesignation, StringTable2.GetString(78590), StringTable2.GetString(77640), StringTable2.GetString(78617)))
             lstrInstructions(ResourceReader.ReadInt32(42408)) = StringTable2.GetString(79584)
             lstrInstructions(ResourceReader.ReadInt32(42412)) = CStr(Holder045.Invoke(txtPhone)).Replace("'", "''")
             lstrInstructions(ResourceReader.ReadInt32(42416)) = StringTable2.GetString(79611)
@@ -86,8 +86,8 @@ Partial Public Class frmEmployee
             Dim lResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Message)
         End If
 
-        AppearanceHelper.Invoke(cboDepartment, ResourceReader.ReadInt32(42460))
-        AppearanceHelper.Invoke(cboDesignation, ResourceReader.ReadInt32(42464))
+        DropDownStyleSetter.Invoke(cboDepartment, ResourceReader.ReadInt32(42460))
+        DropDownStyleSetter.Invoke(cboDesignation, ResourceReader.ReadInt32(42464))
         GridBinder.Invoke(grdEmployees, LoadEmployeeTable(ResourceReader.ReadInt32(42468) <> 0, _employeeId))
         ConfigureGridColumns()
         SetControlsEnabled(ResourceReader.ReadInt32(42472) <> 0)
@@ -107,7 +107,7 @@ Partial Public Class frmEmployee
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), CType(ResourceReader.ReadInt32(42500), SummaryItemType))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), StringTable2.GetString(31559))
 
-        Dim lobjGroupSummary As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
+        Dim lobjGroupSummary As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
     End Sub
 
 #End Region

@@ -36,7 +36,7 @@ Partial Public Class frmEmployee
         ' in both cases.
         If flag Then
             Support.DatabaseModule.SqlText = Support.DayHolder.Run(Support.StringTable2.GetString(18980), Support.SelfHolder007.Run(Support.RecordStore.Defaults.ActiveId))
-            table = Support.DataAccess.Invoke(_dataBase, Support.DatabaseModule.SqlText, Support.StringTable2.GetString(53684), Support.StringTable2.GetString(53893), Support.StringTable2.GetString(54088), Support.StringTable2.GetString(54366))
+            table = Support.NumberingSetupReader.Invoke(_dataBase, Support.DatabaseModule.SqlText, Support.StringTable2.GetString(53684), Support.StringTable2.GetString(53893), Support.StringTable2.GetString(54088), Support.StringTable2.GetString(54366))
             numberPrefix = Support.SelfHolder134.Invoke(Support.RowItemReader.Invoke(Support.RowAccessor.Invoke(Support.CommentHolder.Invoke(table), Support.ResourceReader.ReadInt32(42572)), Support.ResourceReader.ReadInt32(42576)))
             ' The separator and the year part start empty, so a disabled option simply drops out
             ' of the joined number.
@@ -98,15 +98,15 @@ Partial Public Class frmEmployee
     End Sub
 
     Private Sub SetControlsEnabled(ByVal enabled As Boolean)
-        Support.ExtraCharges.Invoke(btnAction1, enabled)
-        Support.ExtraCharges.Invoke(btnAction2, enabled)
+        Support.EnabledStateSetter.Invoke(btnAction1, enabled)
+        Support.EnabledStateSetter.Invoke(btnAction2, enabled)
         ' Buttons 3 to 7 compare the flag with stored values, so they need not follow buttons 1
         ' and 2.
-        Support.ExtraCharges.Invoke(btnAction3, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42648))
-        Support.ExtraCharges.Invoke(btnAction4, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42652))
-        Support.ExtraCharges.Invoke(btnAction5, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42656))
-        Support.ExtraCharges.Invoke(btnAction6, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42660))
-        Support.ExtraCharges.Invoke(btnAction7, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42664))
+        Support.EnabledStateSetter.Invoke(btnAction3, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42648))
+        Support.EnabledStateSetter.Invoke(btnAction4, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42652))
+        Support.EnabledStateSetter.Invoke(btnAction5, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42656))
+        Support.EnabledStateSetter.Invoke(btnAction6, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42660))
+        Support.EnabledStateSetter.Invoke(btnAction7, If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42664))
         ' In one state the entry fields are cleared and both lists restyled before any enable flag
         ' is set, and the other state only sets the flags.
         If If(enabled, 1, 0) = Support.ResourceReader.ReadInt32(42668) Then
@@ -115,8 +115,8 @@ Partial Public Class frmEmployee
             Support.SlotHolder075.Invoke(txtField3, "")
             Support.SlotHolder075.Invoke(txtField4, "")
             Support.TextResetter.Invoke(ctlField5)
-            Support.AppearanceHelper.Invoke(cboList1, Support.ResourceReader.ReadInt32(42672))
-            Support.AppearanceHelper.Invoke(cboList2, Support.ResourceReader.ReadInt32(42676))
+            Support.DropDownStyleSetter.Invoke(cboList1, Support.ResourceReader.ReadInt32(42672))
+            Support.DropDownStyleSetter.Invoke(cboList2, Support.ResourceReader.ReadInt32(42676))
             Support.Holder029.Invoke(txtEmployeeNumber, Support.ResourceReader.ReadInt32(42680) <> 0)
             Support.Holder029.Invoke(txtField2, Support.ResourceReader.ReadInt32(42684) <> 0)
             Support.Holder029.Invoke(txtField3, Support.ResourceReader.ReadInt32(42688) <> 0)

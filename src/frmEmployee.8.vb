@@ -39,14 +39,14 @@ Partial Public Class frmEmployee
     Private Sub OnAmountKeyDown(sender As Object, e As KeyEventArgs) Handles txtSalary.KeyDown
         ' The key data is converted with CInt before the comparison. Only a matching key changes
         ' e.
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42952) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(42952) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(42956) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnCodeKeyDown(sender As Object, e As KeyEventArgs) Handles txtEmployeeNumber.KeyDown
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42960) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(42960) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(42964) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
@@ -56,7 +56,7 @@ Partial Public Class frmEmployee
     End Sub
 
     Private Sub OnNameKeyDown(sender As Object, e As KeyEventArgs) Handles txtEmployeeLastName.KeyDown
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(42968) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(42968) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(42972) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
@@ -89,7 +89,7 @@ Partial Public Class frmEmployee
             ConfigureGridColumns2()
             WindowCenterer.Invoke(Me)
             GridRefresher.Invoke(gvEmployee)
-            CostCenters.Invoke(QuantityRounder.Invoke(gvEmployee))
+            ListClearer.Invoke(GroupSummaryGetter.Invoke(gvEmployee))
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gvEmployee), CType(ResourceReader.ReadInt32(42992), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             ' This summary sets only a field name and a summary type, with no display format and
@@ -97,7 +97,7 @@ Partial Public Class frmEmployee
             Dim mGrpSummaryComm As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(mGrpSummaryComm, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(mGrpSummaryComm, CType(ResourceReader.ReadInt32(42996), DevExpress.Data.SummaryItemType))
-            Dim mCount0 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummaryComm)
+            Dim mCount0 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvEmployee), mGrpSummaryComm)
 
             Dim mGrpSummary As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(mGrpSummary, StringTable2.GetString(27584))
@@ -106,7 +106,7 @@ Partial Public Class frmEmployee
             ' The column is looked up by the same string-table entry that names the summary's
             ' field.
             GroupFooterColumnSetter.Invoke(mGrpSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvEmployee), StringTable2.GetString(27584)))
-            Dim mCount As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gvEmployee), mGrpSummary)
+            Dim mCount As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvEmployee), mGrpSummary)
         End If
     End Sub
 

@@ -13,7 +13,7 @@ Partial Public Class frmInvBillDetail
     Private Sub LoadBillDetail(Optional ByVal sql As String = "")
         TextResetter.Invoke(txtNum)
         ' Clears txtNum first, so it stays empty when the query returns no rows.
-        ValueAssigner.Invoke(txtNum, "")
+        ControlTagSetter.Invoke(txtNum, "")
         DatabaseModule.SqlText = InstanceHolder095.Run(StringTable2.GetString(90102), sql, StringTable2.GetString(90350))
 
         Dim dtr As OleDbDataReader = Nothing
@@ -32,10 +32,10 @@ Partial Public Class frmInvBillDetail
             ' Each row overwrites txtNum, so with several rows the last one read is what remains.
             While DataReaderAdvancer.Invoke(dtr)
                 SlotHolder075.Invoke(txtNum, SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11681))))
-                ValueAssigner.Invoke(txtNum, CObj(TextToIntegerConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660))))))
+                ControlTagSetter.Invoke(txtNum, CObj(TextToIntegerConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660))))))
             End While
         Catch exSql As Exception
-            Dim result As DialogResult = CashDrawerLog.Run(ExceptionMessageReader.Invoke(exSql))
+            Dim result As DialogResult = MessageShower.Invoke(ExceptionMessageReader.Invoke(exSql))
         Finally
             If dtr IsNot Nothing Then
                 ReaderCloser.Invoke(dtr)

@@ -80,7 +80,7 @@ Partial Public Class frmInvBillDetail
     End Sub
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles textBoxItmNumber.KeyDown
-        If PurchaseLedger.Execute(e) = ResourceReader.ReadInt32(49584) Then
+        If KeyCodeReader.Invoke(e) = ResourceReader.ReadInt32(49584) Then
             ' A failed save falls through to the picker, whose result is then saved in its place.
             Dim lOpen As Boolean = SaveBillDetail(Holder045.Execute(textBoxItmNumber))
             If lOpen Then
@@ -108,7 +108,7 @@ Partial Public Class frmInvBillDetail
     End Sub
 
     Private Sub HandleKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles textBoxItmNumber.KeyPress
-        Dim lTest As Boolean = SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Execute(textBoxItmNumber)), "", ResourceReader.ReadInt32(49612) <> 0) = ResourceReader.ReadInt32(49616) Or DoubleConverter.Invoke(SelfHolder042.Invoke(SelfHolder007.Invoke(ReportExporter.Execute(Holder045.Execute(textBoxItmNumber))))) = ResourceReader.ReadDouble(49620)
+        Dim lTest As Boolean = SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Execute(textBoxItmNumber)), "", ResourceReader.ReadInt32(49612) <> 0) = ResourceReader.ReadInt32(49616) Or DoubleConverter.Invoke(SelfHolder042.Invoke(SelfHolder007.Invoke(TextLengthReader.Invoke(Holder045.Execute(textBoxItmNumber))))) = ResourceReader.ReadDouble(49620)
         ' When either test on the current code holds, the key press is left as it is.
         If lTest Then
         Else

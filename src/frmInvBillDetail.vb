@@ -33,7 +33,7 @@ Partial Class frmInvBillDetail
     Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Each case is an offset from a base value read at run time, not a raw key code. Offsets 1
         ' and 4, and any other key, do nothing, and the key is never marked as handled here.
-        Select Case CInt(Global.Support.PurchaseLedger.Attach(e)) - Global.Support.ResourceReader.ReadInt32(47544)
+        Select Case CInt(Global.Support.KeyCodeReader.Invoke(e)) - Global.Support.ResourceReader.ReadInt32(47544)
             Case 0
                 Me.ApplyEntryText(Global.Support.StringTable2.GetString(9452))
             Case 2

@@ -33,7 +33,7 @@ Partial Public Class frmInvBillMain
             GridRefresher.Invoke(grdViewDetl)
             ' This runs on the same collection the four items are added to below, before any of
             ' them.
-            CostCenters.Invoke(QuantityRounder.Invoke(grdViewDetl))
+            ListClearer.Invoke(GroupSummaryGetter.Invoke(grdViewDetl))
             ' The column set here is the one the first summary item uses as its field.
             GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53232))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(87861)), ResourceReader.ReadInt32(53236) <> 0)
@@ -44,28 +44,28 @@ Partial Public Class frmInvBillMain
             SummaryFieldNameSetter.Invoke(item, StringTable2.GetString(87861))
             SummaryTypeSetter.Invoke(item, CType(ResourceReader.ReadInt32(53244), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(item, StringTable2.GetString(31885))
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewDetl), item)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewDetl), item)
 
             item1 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(item1, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(item1, CType(ResourceReader.ReadInt32(53248), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(item1, StringTable2.GetString(31930))
             GroupFooterColumnSetter.Invoke(item1, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(27584)))
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewDetl), item1)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewDetl), item1)
 
             item2 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(item2, StringTable2.GetString(85260))
             SummaryTypeSetter.Invoke(item2, CType(ResourceReader.ReadInt32(53252), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(item2, StringTable2.GetString(99182))
             GroupFooterColumnSetter.Invoke(item2, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85260)))
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewDetl), item2)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewDetl), item2)
 
             item3 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(item3, StringTable2.GetString(85296))
             SummaryTypeSetter.Invoke(item3, CType(ResourceReader.ReadInt32(53256), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(item3, StringTable2.GetString(99217))
             GroupFooterColumnSetter.Invoke(item3, CypressHolder.Invoke(UnitHolder.Invoke(grdViewDetl), StringTable2.GetString(85296)))
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(grdViewDetl), item3)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewDetl), item3)
         End If
 
     End Sub

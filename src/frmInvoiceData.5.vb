@@ -39,7 +39,7 @@ Partial Public Class frmInvoiceData
     Private Sub ForwardEvent(ByVal sender As Object, ByVal e As EventArgs) Handles grid.DoubleClick
         If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdInvoices))) = ConstantTable.ReadInt32(56596) Then
         Else
-            OnDetailButtonClick(ReportSourceResolver.Call(sender), e)
+            OnDetailButtonClick(ObjectValueGetter.Call(sender), e)
         End If
     End Sub
 
@@ -62,15 +62,15 @@ Partial Public Class frmInvoiceData
     End Sub
 
     Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles grid.KeyDown
-        If PurchaseLedger.Invoke(e) = ConstantTable.ReadInt32(56664) Then
-            OnDetailButtonClick(ReportSourceResolver.Call(sender), e)
+        If KeyCodeReader.Invoke(e) = ConstantTable.ReadInt32(56664) Then
+            OnDetailButtonClick(ObjectValueGetter.Call(sender), e)
             KeyHandledSetter.Invoke(e, ConstantTable.ReadInt32(56668) <> 0)
         End If
     End Sub
 
     Private Sub ConfigureGridView(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         GridRefresher.Invoke(gvInvoices)
-        CostCenters.Invoke(QuantityRounder.Invoke(gvInvoices))
+        ListClearer.Invoke(GroupSummaryGetter.Invoke(gvInvoices))
         GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56672) <> 0, ConstantTable.ReadInt32(56676)))
         InitializeGridColumns()
         FormRefresher.Invoke(Me)
@@ -91,7 +91,7 @@ Partial Public Class frmInvoiceData
                 Exit Sub
             End If
             GridRefresher.Invoke(gvInvoices)
-            CostCenters.Invoke(QuantityRounder.Invoke(gvInvoices))
+            ListClearer.Invoke(GroupSummaryGetter.Invoke(gvInvoices))
             ' The column looked up here by name is the one the count summary below is tied to.
             GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56696))
             ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(17178)), ConstantTable.ReadInt32(56700) <> 0)
@@ -101,13 +101,13 @@ Partial Public Class frmInvoiceData
             countSummary = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(countSummary, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(countSummary, CType(ConstantTable.ReadInt32(56708), SummaryItemType))
-            Dim countIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gvInvoices), countSummary)
+            Dim countIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvInvoices), countSummary)
             totalSummary = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(totalSummary, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(totalSummary, CType(ConstantTable.ReadInt32(56712), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(totalSummary, StringTable2.GetString(31930))
             GroupFooterColumnSetter.Invoke(totalSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(27584)))
-            Dim totalIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gvInvoices), totalSummary)
+            Dim totalIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvInvoices), totalSummary)
         End If
     End Sub
 End Class

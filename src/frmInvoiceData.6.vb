@@ -35,7 +35,7 @@ Partial Public Class frmInvoiceData
         Try
             ' These steps and InitializeGridColumns run before the query fills gcInvoices. The
             ' column settings further down run only after the query.
-            CostCenters.Invoke(UnitHolder.Invoke(gvInvoices))
+            ListClearer.Invoke(UnitHolder.Invoke(gvInvoices))
             GridBinder.Invoke(gcInvoices, NothingHolder.Payload)
             InitializeGridColumns()
             ' ConnectionOpener is called on the connection only when its state matches the compared
@@ -62,14 +62,14 @@ Partial Public Class frmInvoiceData
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56788)), StringTable2.GetString(27431))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56792)), StringTable2.GetString(12823))
             FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56796))), ResourceReader.ReadInt32(56800))
-            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56804))), StringTable2.GetString(22572))
+            FormatStringSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56804))), StringTable2.GetString(22572))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56808)), StringTable2.GetString(36003))
             FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56812))), ResourceReader.ReadInt32(56816))
-            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56820))), StringTable2.GetString(22572))
+            FormatStringSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56820))), StringTable2.GetString(22572))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56824)), StringTable2.GetString(85227))
             ProtectedSelfHolder090.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56828)), StringTable2.GetString(13209))
             FormatTypeSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56832))), ResourceReader.ReadInt32(56836))
-            ValueConverter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56840))), StringTable2.GetString(40076))
+            FormatStringSetter.Invoke(DisplayFormatGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56840))), StringTable2.GetString(40076))
             HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56844)))), ResourceReader.ReadInt32(56848))
             HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56852)))), ResourceReader.ReadInt32(56856))
             HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(Holder1032.Invoke(UnitHolder.Invoke(view), ResourceReader.ReadInt32(56860)))), ResourceReader.ReadInt32(56864))
@@ -80,28 +80,28 @@ Partial Public Class frmInvoiceData
             mainView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(gcInvoices))
             DefaultAppearanceFontSetter.Create(SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56876)))
 
-            DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(mainView), CBool(ResourceReader.ReadInt32(56880)))
+            ColumnAutoWidthSetter.Invoke(ViewOptionsReader.Invoke(mainView), CBool(ResourceReader.ReadInt32(56880)))
             GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(mainView), CBool(ResourceReader.ReadInt32(56884)))
             FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(mainView), CBool(ResourceReader.ReadInt32(56888)))
-            TableOrders.Invoke(MenuOptionsReader.Invoke(mainView), CBool(ResourceReader.ReadInt32(56892)))
+            ColumnMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(mainView), CBool(ResourceReader.ReadInt32(56892)))
 
             ' view again refers to gvInvoices, the same view used for the column settings
             ' above.
             view = gvInvoices
-            AutoWidthSetter.Invoke(view, ResourceReader.ReadInt32(56896))
-            ImportReader.Invoke(view, ResourceReader.ReadInt32(56900))
+            IndicatorWidthSetter.Invoke(view, ResourceReader.ReadInt32(56896))
+            GridViewRowHeightSetter.Invoke(view, ResourceReader.ReadInt32(56900))
             Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56904), ResourceReader.ReadInt32(56908)))
             Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56912), ResourceReader.ReadInt32(56916)))
             Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56920)))
             Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56924)))
-            Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56928)))
+            Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56928)))
             RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56932)))
             WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(56936))
             VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(56940))
             HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(56944))
             RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(view), CBool(ResourceReader.ReadInt32(56948)))
             FocusRectStyleSetter.Invoke(view, ResourceReader.ReadInt32(56952))
-            UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), CBool(ResourceReader.ReadInt32(56956)))
+            UseFontSetter.Invoke(AppearanceOptionsReader.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), CBool(ResourceReader.ReadInt32(56956)))
             FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(view), CBool(ResourceReader.ReadInt32(56960)))
             FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56964)))
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(56968))

@@ -11,13 +11,13 @@ Partial Public Class frmInvoiceDetail
     End Sub
     Private Sub InvoiceDetailKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Any open frmProduct instance counts, whatever opened it.
-        Dim frmProductOpened = (From form In ReminderQueue.Invoke().OfType(Of frmProduct)()).Any
+        Dim frmProductOpened = (From form In OpenFormsGetter.Invoke().OfType(Of frmProduct)()).Any
         If frmProductOpened Then
             FormCloser.Execute(ReportContext.ActiveDocument.frmProduct)
         End If
         ' The code box is emptied only when the save succeeds. Otherwise the picker opens so a
         ' product can be chosen instead.
-        If PurchaseLedger.Execute(e) = ResourceReader.ReadInt32(68348) Then
+        If KeyCodeReader.Invoke(e) = ResourceReader.ReadInt32(68348) Then
             If SaveInvoiceDetail(Holder045.Execute(txtProductCode)) Then
                 SlotHolder075.Execute(txtProductCode, "")
             Else
@@ -40,13 +40,13 @@ Partial Public Class frmInvoiceDetail
         Holder043.Execute(txtProductCode)
     End Sub
     Private Sub InvoiceDetailKeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
-        Dim frmProductOpened = (From form In ReminderQueue.Invoke().OfType(Of frmProduct)()).Any
+        Dim frmProductOpened = (From form In OpenFormsGetter.Invoke().OfType(Of frmProduct)()).Any
         If frmProductOpened Then
             FormCloser.Execute(ReportContext.ActiveDocument.frmProduct)
         End If
         ' The work is in the Else branch. It runs only when this condition is false, and the Then
         ' branch is left empty.
-        If SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Execute(txtProductCode)), "", ResourceReader.ReadInt32(68380) <> 0) = ResourceReader.ReadInt32(68384) Or DoubleConverter.Invoke(SelfHolder042.Invoke(SelfHolder007.Invoke(ReportExporter.Execute(Holder045.Execute(txtProductCode))))) = ResourceReader.ReadDouble(68388) Then
+        If SlotHolder106.Invoke(SelfHolder042.Invoke(Holder045.Execute(txtProductCode)), "", ResourceReader.ReadInt32(68380) <> 0) = ResourceReader.ReadInt32(68384) Or DoubleConverter.Invoke(SelfHolder042.Invoke(SelfHolder007.Invoke(TextLengthReader.Invoke(Holder045.Execute(txtProductCode))))) = ResourceReader.ReadDouble(68388) Then
         Else
             ' Each of these three lines reads the box again, so the replacements apply in order
             ' and each one sees the result of the one before.

@@ -3,7 +3,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub LoadInvoiceDetail(Optional ByVal invoiceNo As String = "")
         Support.TextResetter.Invoke(_invoiceIdTextBox)
-        Support.ValueAssigner.Invoke(_invoiceIdTextBox, "")
+        Support.ControlTagSetter.Invoke(_invoiceIdTextBox, "")
 
         Support.TextResetter.Invoke(_customerNameTextBox)
         Support.TextResetter.Invoke(txtDate)
@@ -27,7 +27,7 @@ Partial Public Class frmInvoiceDetail
             reader = Support.CommandReaderExecutor.Invoke(Support.DatabaseModule.Command)
             Do While Support.DataReaderAdvancer.Invoke(reader)
                 Support.SlotHolder075.Invoke(_invoiceIdTextBox, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14163))))
-                Support.ValueAssigner.Invoke(_invoiceIdTextBox, Support.ValueToDoubleConverter.Invoke(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))))
+                Support.ControlTagSetter.Invoke(_invoiceIdTextBox, Support.ValueToDoubleConverter.Invoke(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14184)))))
                 Support.SlotHolder075.Invoke(txtDate, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32563))))
 
                 If If(Support.SlotHolder106.Execute(Support.SelfHolder042.Execute(Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(32635)))), "", Support.ResourceReader.ReadInt32(68860) <> 0) = Support.ResourceReader.ReadInt32(68864), 1, 0) = Support.ResourceReader.ReadInt32(68868) Then
@@ -154,7 +154,7 @@ Partial Public Class frmInvoiceDetail
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 reader.Close()
             End If
-            Support.CashDrawerLog.Execute(Support.ExceptionMessageReader.Invoke(ex))
+            Support.MessageShower.Invoke(Support.ExceptionMessageReader.Invoke(ex))
         End Try
     End Sub
 

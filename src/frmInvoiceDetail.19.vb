@@ -17,7 +17,7 @@ Partial Class frmInvoiceDetail
     Private Sub SuppressKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _discountPercentTextBox.KeyDown
         ' The key value is compared as an Integer. Only the matched key has its flag set and the
         ' follow-up call made. Other keys leave e untouched.
-        If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(71372) Then
+        If CInt(Support.KeyCodeReader.Invoke(e)) = Support.ConstantTable.ReadInt32(71372) Then
             Support.KeyHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71376) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         End If
@@ -25,7 +25,7 @@ Partial Class frmInvoiceDetail
 
     Private Sub FilterNumericKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _specialDiscountTextBox.KeyPress
         Dim h As Integer
-        If Not Support.BoolConverter.Invoke(chkNumericOnly) OrElse Not Support.LotTracking.Invoke(chkNumericOnly) Then
+        If Not Support.BoolConverter.Invoke(chkNumericOnly) OrElse Not Support.EnabledStateReader.Invoke(chkNumericOnly) Then
             h = Support.ConstantTable.ReadInt32(71380)
         Else
             h = Support.ConstantTable.ReadInt32(71384)
@@ -48,7 +48,7 @@ Partial Class frmInvoiceDetail
     Private Sub SuppressEnterKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _specialDiscountTextBox.KeyDown
         ' Same shape as SuppressKeyDown, with its own table entries. Changing one does not change
         ' the other.
-        If CInt(Support.PurchaseLedger.Invoke(e)) = Support.ConstantTable.ReadInt32(71404) Then
+        If CInt(Support.KeyCodeReader.Invoke(e)) = Support.ConstantTable.ReadInt32(71404) Then
             Support.KeyHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71408) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         End If
@@ -154,9 +154,9 @@ Partial Class frmInvoiceDetail
     End Sub
 
     Private Sub ValidateItemCode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemCode.Leave
-        ' Or, not OrElse: both tests always run, so ReportExporter.Invoke reads the text even when
+        ' Or, not OrElse: both tests always run, so TextLengthReader.Invoke reads the text even when
         ' the first test has already matched.
-        If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtItemCode), "", Support.ConstantTable.ReadInt32(71504) <> 0) = Support.ConstantTable.ReadInt32(71508) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtItemCode)) = Support.ConstantTable.ReadInt32(71512) Then
+        If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtItemCode), "", Support.ConstantTable.ReadInt32(71504) <> 0) = Support.ConstantTable.ReadInt32(71508) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtItemCode)) = Support.ConstantTable.ReadInt32(71512) Then
             Support.SlotHolder075.Invoke(txtItemCode, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71516)))
         End If
     End Sub
@@ -167,7 +167,7 @@ Partial Class frmInvoiceDetail
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71524) <> 0)
             ' Same two-test check as ValidateItemCode, with both operands always evaluated. Keep
             ' the two in step when either changes.
-            c = Support.SlotHolder106.Run(Support.Holder045.Invoke(txtItemCode), "", Support.ConstantTable.ReadInt32(71528) <> 0) = Support.ConstantTable.ReadInt32(71532) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtItemCode)) = Support.ConstantTable.ReadInt32(71536)
+            c = Support.SlotHolder106.Run(Support.Holder045.Invoke(txtItemCode), "", Support.ConstantTable.ReadInt32(71528) <> 0) = Support.ConstantTable.ReadInt32(71532) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtItemCode)) = Support.ConstantTable.ReadInt32(71536)
             If c Then Support.SlotHolder075.Invoke(txtItemCode, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71540)))
             ' Runs after the default is applied, so a defaulted item code is also rewritten
             ' through these two calls before anything below reads it.
@@ -198,7 +198,7 @@ Partial Class frmInvoiceDetail
         Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71556)
         If c Then
             Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71560) <> 0)
-            c = Support.SlotHolder106.Run(Support.Holder045.Invoke(_quantityTextBox), "", Support.ConstantTable.ReadInt32(71564) <> 0) = Support.ConstantTable.ReadInt32(71568) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(_quantityTextBox)) = Support.ConstantTable.ReadInt32(71572)
+            c = Support.SlotHolder106.Run(Support.Holder045.Invoke(_quantityTextBox), "", Support.ConstantTable.ReadInt32(71564) <> 0) = Support.ConstantTable.ReadInt32(71568) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(_quantityTextBox)) = Support.ConstantTable.ReadInt32(71572)
             If c Then Support.SlotHolder075.Invoke(_quantityTextBox, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71576)))
             ' As with the item code, the rewrite follows the default, so an empty quantity that
             ' was defaulted is rewritten too before RecalculateTotals runs.

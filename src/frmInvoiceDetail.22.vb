@@ -12,7 +12,7 @@ Partial Public Class frmInvoiceDetail
         Dim holderSize As System.Drawing.Size
         ' holderSize is reused. It is filled here for the placeholder, then refilled below for the
         ' combo box.
-        ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72672), ResourceReader.ReadInt32(72676))
+        SizeSetter.Execute(holderSize, ResourceReader.ReadInt32(72672), ResourceReader.ReadInt32(72676))
         PlaceHolderSizeSetter.Invoke(toolHolder, holderSize)
         ' CType does not check that the stored integer is a defined ComboBoxStyle value, so an
         ' out-of-range number passes through unchanged.
@@ -30,10 +30,10 @@ Partial Public Class frmInvoiceDetail
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62476))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62497))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_cmbCustomer), StringTable2.GetString(62520))
-        AppearanceHelper.Invoke(_cmbCustomer, ResourceReader.ReadInt32(72684))
-        ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72688), ResourceReader.ReadInt32(72692))
+        DropDownStyleSetter.Invoke(_cmbCustomer, ResourceReader.ReadInt32(72684))
+        SizeSetter.Execute(holderSize, ResourceReader.ReadInt32(72688), ResourceReader.ReadInt32(72692))
         ControlSizeSetter.Invoke(_cmbCustomer, holderSize)
-        LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _cmbCustomer)
+        LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(PlaceHolderControlGetter.Invoke(toolHolder)), _cmbCustomer)
         ToolIdSetter.Invoke(toolHolder, ResourceReader.ReadInt32(72696))
         ToolbarToolInserter.Invoke(ViewerToolsReader.Invoke(ViewerToolbarGetter.Invoke(_viewerOne)), ResourceReader.ReadInt32(72700), toolHolder)
     End Sub
@@ -45,17 +45,17 @@ Partial Public Class frmInvoiceDetail
     Private Sub LayoutSecondaryComboBox()
         Dim toolHolder As DataDynamics.ActiveReports.Toolbar.PlaceHolder = ToolbarPlaceHolderFactory.Execute()
         Dim holderSize As System.Drawing.Size
-        ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72704), ResourceReader.ReadInt32(72708))
+        SizeSetter.Execute(holderSize, ResourceReader.ReadInt32(72704), ResourceReader.ReadInt32(72708))
         PlaceHolderSizeSetter.Invoke(toolHolder, holderSize)
         ComboBoxDropDownStyleSetter.Invoke(_modeComboBox, CType(ResourceReader.ReadInt32(72712), System.Windows.Forms.ComboBoxStyle))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62308))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62329))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62350))
         ComboItemAdder.Invoke(ComboBoxItemsGetter.Invoke(_modeComboBox), StringTable2.GetString(62371))
-        AppearanceHelper.Invoke(_modeComboBox, ResourceReader.ReadInt32(72716))
-        ReportFilters.Execute(holderSize, ResourceReader.ReadInt32(72720), ResourceReader.ReadInt32(72724))
+        DropDownStyleSetter.Invoke(_modeComboBox, ResourceReader.ReadInt32(72716))
+        SizeSetter.Execute(holderSize, ResourceReader.ReadInt32(72720), ResourceReader.ReadInt32(72724))
         ControlSizeSetter.Invoke(_modeComboBox, holderSize)
-        LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(ColumnFilters.Invoke(toolHolder)), _modeComboBox)
+        LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(PlaceHolderControlGetter.Invoke(toolHolder)), _modeComboBox)
         ToolIdSetter.Invoke(toolHolder, ResourceReader.ReadInt32(72728))
         ToolbarToolInserter.Invoke(ViewerToolsReader.Invoke(ViewerToolbarGetter.Invoke(_viewerOne)), ResourceReader.ReadInt32(72732), toolHolder)
     End Sub
@@ -136,14 +136,14 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub HandlePrimaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _customerIdTextBox.KeyDown
-        If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72804) Then
+        If KeyCodeReader.Invoke(e) = ResourceReader.ReadInt32(72804) Then
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(72808) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub HandlePrimaryEscapeKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _customerTaxIdTextBox.KeyDown
-        If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72812) Then
+        If KeyCodeReader.Invoke(e) = ResourceReader.ReadInt32(72812) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(72816) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
@@ -159,7 +159,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub HandleSecondaryKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _invoiceIdTextBox.KeyDown
-        If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72828) Then
+        If KeyCodeReader.Invoke(e) = ResourceReader.ReadInt32(72828) Then
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(72832) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
@@ -169,7 +169,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub HandleNavigationKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _bankRefTextBox.KeyDown
-        If PurchaseLedger.Invoke(e) = ResourceReader.ReadInt32(72836) Then
+        If KeyCodeReader.Invoke(e) = ResourceReader.ReadInt32(72836) Then
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(72840) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else

@@ -131,42 +131,42 @@ Partial Public Class frmInvoiceDetail
     Private Sub OnPrimaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtFirstAmount.KeyDown
         ' The key is compared as an integer. Every key-down handler here has this shape and shows
         ' the same message string as the key-press validators.
-        If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73024) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(73024) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73028) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnSecondaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtSecondAmount.KeyDown
-        If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73032) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(73032) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73036) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnTertiaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtTermDays.KeyDown
-        If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73040) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(73040) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73044) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnQuaternaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtRoundOff.KeyDown
-        If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73048) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(73048) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73052) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnQuinaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtCreditLimit.KeyDown
-        If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73056) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(73056) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73060) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnSenaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtCreditTerm.KeyDown
-        If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73064) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(73064) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73068) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
@@ -200,7 +200,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub OnSeptenaryKeyDown(sender As Object, e As KeyEventArgs) Handles txtFreight.KeyDown
-        If CInt(PurchaseLedger.Apply(e)) = ResourceReader.ReadInt32(73096) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(73096) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73100) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If

@@ -13,7 +13,7 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles txtSelection.KeyDown
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(73328) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(73328) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(73332) <> 0)
             SlotHolder130.Invoke(StringTable2.GetString(11733))
         End If
@@ -34,9 +34,9 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub ApplyConvertedFilterClick(sender As Object, e As EventArgs) Handles dtpToDate.ValueChanged
-        ' Fills the same label as ApplyFilterClick, but reads each date through ColumnWidthReader
+        ' Fills the same label as ApplyFilterClick, but reads each date through TextPropertyReader
         ' and ValueToDateConverter first.
-        SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(ValueToDateConverter.Invoke(ColumnWidthReader.Invoke(dtpFromDate)), ValueToDateConverter.Invoke(ColumnWidthReader.Invoke(dtpToDate))))
+        SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(ValueToDateConverter.Invoke(TextPropertyReader.Invoke(dtpFromDate)), ValueToDateConverter.Invoke(TextPropertyReader.Invoke(dtpToDate))))
     End Sub
 
     Private Sub ConfirmAndSaveClick(sender As Object, e As EventArgs) Handles chkConfirm.Click

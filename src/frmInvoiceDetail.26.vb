@@ -51,9 +51,9 @@ Partial Public Class frmInvoiceDetail
             Dim dgv As DataGridViewX = _dataGridView
             ' The three product-grid columns are looked up by name. These keys must match the
             ' grid's column names in both branches.
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73412) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73416) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73420) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73412) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73416) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73420) <> 0)
             dgv = Support.DataGridViewXHolder.Grid
             Support.Holder043.Invoke(txtClass4)
         Else
@@ -84,9 +84,9 @@ Partial Public Class frmInvoiceDetail
             Support.EditableFlagSetter.Invoke(txtClass6, Support.ResourceReader.ReadInt32(73472) <> 0)
             Support.EditableFlagSetter.Invoke(txtClass3, Support.ResourceReader.ReadInt32(73476) <> 0)
             Dim dgv As DataGridViewX = _dataGridView
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73480) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73484) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73488) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(73480) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(73484) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(dgv), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(73488) <> 0)
             dgv = Support.DataGridViewXHolder.Grid
             ' Totals are recomputed only in this state. The call runs last, after every field and
             ' column has been switched.
@@ -102,7 +102,7 @@ Partial Public Class frmInvoiceDetail
 
         ' The default is written first so the conversion on the next line works on it instead of
         ' on the empty or rejected text. VB's Or evaluates both checks every time.
-        If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass4), "", Support.ResourceReader.ReadInt32(73492) <> 0) = Support.ResourceReader.ReadInt32(73496) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtClass4)) = Support.ResourceReader.ReadInt32(73500) Then Support.SlotHolder075.Invoke(txtClass4, Support.StringTable2.GetString(10638))
+        If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass4), "", Support.ResourceReader.ReadInt32(73492) <> 0) = Support.ResourceReader.ReadInt32(73496) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtClass4)) = Support.ResourceReader.ReadInt32(73500) Then Support.SlotHolder075.Invoke(txtClass4, Support.StringTable2.GetString(10638))
         ' This also runs when the text was valid, so a typed amount is rewritten in this format on
         ' every exit. The format string is the same one used as the default above.
         Support.SlotHolder075.Invoke(txtClass4, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass4)), Support.StringTable2.GetString(10638)))
@@ -115,7 +115,7 @@ Partial Public Class frmInvoiceDetail
     ''' </summary>
     Private Sub txtClass1_Leave(sender As Object, e As EventArgs) Handles txtClass1.Leave
 
-        If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass1), "", Support.ResourceReader.ReadInt32(73504) <> 0) = Support.ResourceReader.ReadInt32(73508) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtClass1)) = Support.ResourceReader.ReadInt32(73512) Then Support.SlotHolder075.Invoke(txtClass1, Support.StringTable2.GetString(10638))
+        If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass1), "", Support.ResourceReader.ReadInt32(73504) <> 0) = Support.ResourceReader.ReadInt32(73508) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtClass1)) = Support.ResourceReader.ReadInt32(73512) Then Support.SlotHolder075.Invoke(txtClass1, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtClass1, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass1)), Support.StringTable2.GetString(10638)))
 
     End Sub
@@ -126,7 +126,7 @@ Partial Public Class frmInvoiceDetail
     ''' </summary>
     Private Sub txtClass2_Leave(sender As Object, e As EventArgs) Handles txtClass2.Leave
 
-        If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass2), "", Support.ResourceReader.ReadInt32(73516) <> 0) = Support.ResourceReader.ReadInt32(73520) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtClass2)) = Support.ResourceReader.ReadInt32(73524) Then Support.SlotHolder075.Invoke(txtClass2, Support.StringTable2.GetString(10638))
+        If Support.SlotHolder106.Call(Support.Holder045.Invoke(txtClass2), "", Support.ResourceReader.ReadInt32(73516) <> 0) = Support.ResourceReader.ReadInt32(73520) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtClass2)) = Support.ResourceReader.ReadInt32(73524) Then Support.SlotHolder075.Invoke(txtClass2, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtClass2, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtClass2)), Support.StringTable2.GetString(10638)))
 
     End Sub

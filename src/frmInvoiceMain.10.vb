@@ -24,7 +24,7 @@ Partial Public Class frmInvoiceMain
             End If
 
             GridRefresher.Invoke(gridViewInvMain)
-            CostCenters.Invoke(QuantityRounder.Invoke(gridViewInvMain))
+            ListClearer.Invoke(GroupSummaryGetter.Invoke(gridViewInvMain))
             ShowGroupedColumnsSetter.Invoke(ViewOptionsReader.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77852) <> 0)
             ' Each column is looked up by name twice, once per call, so a name with no matching
             ' column fails here.
@@ -38,7 +38,7 @@ Partial Public Class frmInvoiceMain
             ' name, so that name must exist in the grid.
             groupItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(groupItem, StringTable2.GetString(17178))
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), groupItem)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gridViewInvMain), groupItem)
             ' The footer mode is set after the first item is added and before the other two.
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77872), GroupFooterShowMode))
 
@@ -47,14 +47,14 @@ Partial Public Class frmInvoiceMain
             SummaryTypeSetter.Invoke(totalItem, CType(ResourceReader.ReadInt32(77876), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(totalItem, StringTable2.GetString(139273))
             GroupFooterColumnSetter.Invoke(totalItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(137844)))
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), totalItem)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gridViewInvMain), totalItem)
 
             extraItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(extraItem, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(extraItem, CType(ResourceReader.ReadInt32(77880), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(extraItem, StringTable2.GetString(139318))
             GroupFooterColumnSetter.Invoke(extraItem, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(18436)))
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), extraItem)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gridViewInvMain), extraItem)
         End If
     End Sub
 
@@ -66,17 +66,17 @@ Partial Public Class frmInvoiceMain
                 SaveFD = SaveFileDialogFactory.Execute()
                 ' The progress panel is switched here and switched back after the Try block, so a
                 ' caught exception still restores it.
-                ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77888) <> 0)
+                EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77888) <> 0)
 
                 If PanelRegistry.Invoke(gridViewInvMain) < ResourceReader.ReadInt32(77892) Then
-                    ReorderRules.Invoke(SaveFD, StringTable2.GetString(33764))
+                    FileDialogFilterSetter.Invoke(SaveFD, StringTable2.GetString(33764))
                 Else
-                    ReorderRules.Invoke(SaveFD, StringTable2.GetString(33835))
+                    FileDialogFilterSetter.Invoke(SaveFD, StringTable2.GetString(33835))
                 End If
                 FileDialogTitleSetter.Invoke(SaveFD, StringTable2.GetString(33872))
-                PriceHistory.Invoke(SaveFD, StringTable2.GetString(33909))
+                DefaultExtensionSetter.Invoke(SaveFD, StringTable2.GetString(33909))
                 DialogFileNameSetter.Invoke(SaveFD, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
-                ReportFilter.Invoke(SaveFD, ResourceReader.ReadInt32(77896) <> 0)
+                RestoreDirectorySetter.Invoke(SaveFD, ResourceReader.ReadInt32(77896) <> 0)
 
                 ' Nothing is written unless the dialog result equals the configured value, so
                 ' cancelling skips both the export and opening the file.
@@ -100,7 +100,7 @@ Partial Public Class frmInvoiceMain
                 Dim result As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
-            ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77924) <> 0)
+            EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77924) <> 0)
         End If
     End Sub
 
@@ -110,23 +110,23 @@ Partial Public Class frmInvoiceMain
         Dim PrintSys As PrintingSystem
 
         If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77928) Then
-            ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77932) <> 0)
+            EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77932) <> 0)
             Try
             SaveFD = SaveFileDialogFactory.Execute()
 
-            ReorderRules.Invoke(SaveFD, StringTable2.GetString(33925))
+            FileDialogFilterSetter.Invoke(SaveFD, StringTable2.GetString(33925))
             FileDialogTitleSetter.Invoke(SaveFD, StringTable2.GetString(33968))
-            PriceHistory.Invoke(SaveFD, StringTable2.GetString(34003))
+            DefaultExtensionSetter.Invoke(SaveFD, StringTable2.GetString(34003))
             DialogFileNameSetter.Invoke(SaveFD, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
-            ReportFilter.Invoke(SaveFD, ResourceReader.ReadInt32(77936) <> 0)
+            RestoreDirectorySetter.Invoke(SaveFD, ResourceReader.ReadInt32(77936) <> 0)
 
             If CInt(DialogShower.Invoke(SaveFD)) = ResourceReader.ReadInt32(77940) Then
                 ' This view setting is changed before the link is built and is not changed back in
                 ' this method.
-                PrintAutoWidthSetter.Invoke(ControlAccessor.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77944) <> 0)
+                PrintAutoWidthSetter.Invoke(PrintOptionsReader.Invoke(gridViewInvMain), ResourceReader.ReadInt32(77944) <> 0)
 
                 PrintSys = PrintingSystemFactory.Execute()
-                Rpt = ListItemFactory.Execute(PrintSys)
+                Rpt = PrintLinkFactory.Execute(PrintSys)
                 Try
                 PrintLinkComponentSetter.Invoke(Rpt, gridInvMain)
 
@@ -147,7 +147,7 @@ Partial Public Class frmInvoiceMain
                 Dim result As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
-            ExtraCharges.Invoke(pnlProgress, ResourceReader.ReadInt32(77948) <> 0)
+            EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77948) <> 0)
         End If
     End Sub
 
@@ -159,7 +159,7 @@ Partial Public Class frmInvoiceMain
             ConfigureGridColumns2()
             LayoutPerformer.Invoke(Me)
             GridRefresher.Invoke(gridViewInvMain)
-            CostCenters.Invoke(QuantityRounder.Invoke(gridViewInvMain))
+            ListClearer.Invoke(GroupSummaryGetter.Invoke(gridViewInvMain))
             GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(11681)), ResourceReader.ReadInt32(77960))
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(gridViewInvMain), CType(ResourceReader.ReadInt32(77964), GroupFooterShowMode))
 
@@ -168,14 +168,14 @@ Partial Public Class frmInvoiceMain
             SummaryTypeSetter.Invoke(SumItem, CType(ResourceReader.ReadInt32(77968), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(SumItem, StringTable2.GetString(31885))
             ' This first item, unlike Sum2, is not tied to a column.
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), SumItem)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gridViewInvMain), SumItem)
 
             Dim Sum2 As GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(Sum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(Sum2, CType(ResourceReader.ReadInt32(77972), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(Sum2, StringTable2.GetString(31930))
             GroupFooterColumnSetter.Invoke(Sum2, CypressHolder.Invoke(UnitHolder.Invoke(gridViewInvMain), StringTable2.GetString(27584)))
-            GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(gridViewInvMain), Sum2)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gridViewInvMain), Sum2)
         End If
     End Sub
 

@@ -69,7 +69,7 @@ Partial Public Class frmInvoiceMain
         ControlLeftSetter.Invoke(ChkSearchProduct, ControlLeftReader.Invoke(SearchDateControl) + ControlWidthReader.Invoke(SearchDateControl) + ConstantTable.ReadInt32(75004))
         Holder043.Attach(FirstInputControl)
         Call InitializeInvoiceGrid()
-        DiscountRule.Attach(InvoiceDateControl, ControlFaceColorGetter.Invoke())
+        ControlBackColorSetter.Invoke(InvoiceDateControl, ControlFaceColorGetter.Invoke())
     End Sub
 
 #End Region

@@ -13,7 +13,7 @@ Partial Public Class frmInvoiceMain
 
       Support.GridRefresher.Invoke(GrdView)
 
-      Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(GrdView))
+      Support.ListClearer.Invoke(Support.GroupSummaryGetter.Invoke(GrdView))
 
       ' The integer is cast straight to GroupFooterShowMode, so a stored value outside that enum
       ' is not caught here.
@@ -33,7 +33,7 @@ Partial Public Class frmInvoiceMain
 
       Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalInclTax), Support.StringTable2.GetString(31600))
 
-      Dim sumTotalInclTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
+      Dim sumTotalInclTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
 
       colTotalExclCurTax = Support.GridColumnFactory.Invoke()
 
@@ -43,7 +43,7 @@ Partial Public Class frmInvoiceMain
 
       Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalExclCurTax), Support.StringTable2.GetString(31518))
 
-      Dim sumTotalExclCurTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
+      Dim sumTotalExclCurTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
 
       Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
@@ -55,7 +55,7 @@ Partial Public Class frmInvoiceMain
 
       Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
-      Dim sumNonCreditTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
+      Dim sumNonCreditTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
       End Sub
 
@@ -66,7 +66,7 @@ Partial Public Class frmInvoiceMain
 
       Support.GridRefresher.Invoke(GrdView)
 
-      Support.CostCenters.Invoke(Support.QuantityRounder.Invoke(GrdView))
+      Support.ListClearer.Invoke(Support.GroupSummaryGetter.Invoke(GrdView))
 
         Support.FooterVisibilitySetter.Invoke(Support.ProtectedSelfHolder123.Invoke(GrdView), Support.ResourceReader.ReadInt32(76420) <> 0)
 
@@ -80,7 +80,7 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotal), Support.StringTable2.GetString(31518))
 
-        Dim sumTotal As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
+        Dim sumTotal As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
 
         Dim colTax As DevExpress.XtraGrid.Columns.GridColumn
 
@@ -92,7 +92,7 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
-        Dim sumNonCreditTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
+        Dim sumNonCreditTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
         Dim colCurTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
@@ -102,7 +102,7 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colCurTax), Support.StringTable2.GetString(31518))
 
-        Dim sumCurTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
+        Dim sumCurTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
 
         colTax = Support.GridColumnFactory.Invoke()
 
@@ -112,7 +112,7 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTax), Support.StringTable2.GetString(31518))
 
-        Dim sumTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.QuantityRounder.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
+        Dim sumTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
 
     End Sub
 
@@ -127,15 +127,15 @@ Partial Public Class frmInvoiceMain
     Private Sub OpenInvoiceDetail()
         ' An existing frmInvoiceDetail is reused and only its one flag is set; a new one also gets
         ' its host form and dock style.
-        If DirectCast(Support.ReminderQueue.Run(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
+        If DirectCast(Support.OpenFormsGetter.Invoke(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
             Dim frmDetail As frmInvoiceDetail = Support.ReportContext.ActiveDocument.DetailForm
             Support.KeyPreviewSetter.Invoke(frmDetail, Support.ResourceReader.ReadInt32(76460) <> 0)
             frmDetail = Support.InvoiceDetailFormHolder.Form
         Else
             Dim frmDetailNew As frmInvoiceDetail = Support.ReportContext.ActiveDocument.DetailForm
-            Support.AboutBox.Invoke(frmDetailNew, Support.ReportContext.ActiveDocument.HostForm)
+            Support.MdiParentSetter.Invoke(frmDetailNew, Support.ReportContext.ActiveDocument.HostForm)
             Support.KeyPreviewSetter.Invoke(frmDetailNew, Support.ResourceReader.ReadInt32(76464) <> 0)
-            Support.TerminalLock.Invoke(frmDetailNew, CType(Support.ResourceReader.ReadInt32(76468), System.Windows.Forms.DockStyle))
+            Support.DockSetter.Invoke(frmDetailNew, CType(Support.ResourceReader.ReadInt32(76468), System.Windows.Forms.DockStyle))
             Support.WindowShower.Invoke(frmDetailNew)
             frmDetailNew = Support.InvoiceDetailFormHolder.Form
         End If
@@ -203,7 +203,7 @@ Partial Public Class frmInvoiceMain
             Try
                 ' The value is read from a GrdView cell found by column name and stays in
                 ' _cachedTicks after the handler ends.
-                _cachedTicks = Support.ValueToDoubleConverter.Invoke(Support.SelfHolder134.Invoke(Support.CriteriaBuilder.Invoke(GrdView, Support.FocusedRowHandleReader.Invoke(GrdView), Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27322)))))
+                _cachedTicks = Support.ValueToDoubleConverter.Invoke(Support.SelfHolder134.Invoke(Support.RowCellValueReader.Invoke(GrdView, Support.FocusedRowHandleReader.Invoke(GrdView), Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(GrdView), Support.StringTable2.GetString(27322)))))
                 ' The plain Or evaluates both tests, so NothingChecker always sees _cachedTicks; either
                 ' test being true ends the handler before any flag is written.
                 skip = Support.NothingChecker.Run(_cachedTicks) Or If(_cachedTicks > Support.ResourceReader.ReadInt32(76528), 1, 0) = Support.ResourceReader.ReadInt32(76532)

@@ -48,10 +48,10 @@ Partial Public Class frmMain
             ' icon are cast from stored integers; CType to an enum does not range-check, so an
             ' out-of-range value still casts without error.
             MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), GetString(3688), CType(ReadInt32(82092), MessageBoxButtons), CType(ReadInt32(82096), MessageBoxIcon))
-            ' Mirrors the check before the query: ColorTheme is applied to the connection only
+            ' Mirrors the check before the query: ConnectionCloser is applied to the connection only
             ' when ConnectionStateReader's result matches this constant.
             If CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ReadInt32(82100) Then
-                ColorTheme.Invoke(DatabaseModule.Connection)
+                ConnectionCloser.Invoke(DatabaseModule.Connection)
             End If
             ' If ProjectErrorClearer returns, execution falls through to the second block with storedValue as
             ' it stood when the error occurred.
@@ -158,11 +158,11 @@ Partial Public Class frmMain
                 If If(TableExistenceChecker.Invoke(Me, GetString(152796)), 1, 0) = ReadInt32(82192) Then
                     InvoiceBillTableCreator.Invoke(Me)
                 End If
-                ' The sheet form is passed to ModalDialogShower only after CounterSheets runs.
+                ' The sheet form is passed to ModalDialogShower only after InvBillDetailTableCreator runs.
                 ' PendingEventsProcessor follows it here, just as it follows the finish form at the end of
                 ' the branch.
                 If If(TableExistenceChecker.Invoke(Me, GetString(152817)), 1, 0) = ReadInt32(82196) Then
-                    CounterSheets.Invoke(Me)
+                    InvBillDetailTableCreator.Invoke(Me)
                     ModalDialogShower.Invoke(ReportContext.ActiveDocument.SheetForm)
                     PendingEventsProcessor.Execute()
                 End If

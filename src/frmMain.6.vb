@@ -15,7 +15,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub LoadWindowSettings(sender As Object, e As System.EventArgs) Handles swToolBar.ValueChanged
-        If BarcodeReader.Invoke(Me.barManager) Then
+        If VisibleStateReader.Invoke(Me.barManager) Then
             MenuItemVisibilitySetter.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82980) <> 0)
             _isInitialized = ResourceReader.ReadInt32(82984) <> 0
         Else
@@ -51,34 +51,34 @@ Partial Public Class frmMain
 
     Private Sub ApplyStyleVariant2(sender As Object, e As System.EventArgs) Handles itemOffice2010Blue.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83004))
-        ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83008), eStyle))
+        ApplyThemeSettings(_themeIndex, BlackColorGetter.Invoke(), BlackColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83008), eStyle))
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
     Private Sub ApplyStyleVariant3(sender As Object, e As System.EventArgs) Handles itemOffice2007Blue.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83012))
-        ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83016), eStyle))
+        ApplyThemeSettings(_themeIndex, BlackColorGetter.Invoke(), BlackColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83016), eStyle))
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
     Private Sub ApplyStyleVariant4(sender As Object, e As System.EventArgs) Handles itemMetro.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83020))
-        ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83024), eStyle))
+        ApplyThemeSettings(_themeIndex, BlackColorGetter.Invoke(), BlackColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83024), eStyle))
         ' This variant and variant 5 also restyle the status bar, unlike the other five.
-        DocumentNumbering.Invoke(Me.statusBar, GiftWrapOptions.Invoke())
+        StatusBarBackColorSetter.Invoke(Me.statusBar, BlackColorGetter.Invoke())
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
     Private Sub ApplyStyleVariant5(sender As Object, e As System.EventArgs) Handles itemMobile2014.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83028))
         ApplyThemeSettings(_themeIndex, WhiteColorGetter.Invoke(), WhiteColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83032), eStyle))
-        DocumentNumbering.Invoke(Me.statusBar, GiftWrapOptions.Invoke())
+        StatusBarBackColorSetter.Invoke(Me.statusBar, BlackColorGetter.Invoke())
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
     Private Sub ApplyStyleVariant6(sender As Object, e As System.EventArgs) Handles itemVS2012Light.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83036))
-        ApplyThemeSettings(_themeIndex, GiftWrapOptions.Invoke(), GiftWrapOptions.Invoke(), CType(ResourceReader.ReadInt32(83040), eStyle))
+        ApplyThemeSettings(_themeIndex, BlackColorGetter.Invoke(), BlackColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83040), eStyle))
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 

@@ -60,7 +60,7 @@ Partial Public Class frmManageDetail
 
       Dim grid As DataGridView = dgvDetailVoucher
 
-      LedgerPosting.Apply(grid, ResourceReader.ReadInt32(84832) <> 0)
+      RowAddFlagSetter.Invoke(grid, ResourceReader.ReadInt32(84832) <> 0)
       AllowUserToDeleteRowsSetter.Invoke(grid, ResourceReader.ReadInt32(84836) <> 0)
       AllowUserToResizeRowsSetter.Invoke(grid, ResourceReader.ReadInt32(84840) <> 0)
       ColumnReorderFlagSetter.Invoke(grid, ResourceReader.ReadInt32(84844) <> 0)
@@ -75,9 +75,9 @@ Partial Public Class frmManageDetail
       RowHeadersVisibleSetter.Invoke(grid, ResourceReader.ReadInt32(84876) <> 0)
       AutoSizeColumnsModeSetter.Invoke(dgvDetailVoucher, CType(ResourceReader.ReadInt32(84880), DataGridViewAutoSizeColumnsMode))
 
-      Dim cellStyle As DataGridViewCellStyle = ShiftReports.Apply(grid)
+      Dim cellStyle As DataGridViewCellStyle = ColumnHeadersStyleGetter.Invoke(grid)
       SummaryPanel.Apply(cellStyle, HighlightColorGetter.Create())
-      ShippingRates.Apply(cellStyle, WhiteColorGetter.Invoke())
+      SelectionForeColorSetter.Invoke(cellStyle, WhiteColorGetter.Invoke())
       CellStyleFontSetter.Invoke(cellStyle, StyledFontFactory.Evaluate(FontGetter.Apply(dgvDetailVoucher), CType(ResourceReader.ReadInt32(84884), System.Drawing.FontStyle)))
       cellStyle = CellStyleHolder.CellStyle
 
@@ -87,15 +87,15 @@ Partial Public Class frmManageDetail
    End Sub
 
    Private Sub SetControlsEnabled(ByVal bEnabled As Boolean)
-      ExtraCharges.Apply(btnAdd, bEnabled)
-      ExtraCharges.Apply(btnEdit, bEnabled)
+      EnabledStateSetter.Apply(btnAdd, bEnabled)
+      EnabledStateSetter.Apply(btnEdit, bEnabled)
       ' btnAdd and btnEdit follow bEnabled directly. Each of these four compares bEnabled as 0 or
       ' 1 with its own stored value, so any of them can follow the flag or take the opposite
       ' state.
-      ExtraCharges.Apply(btnSave, If(bEnabled, 1, 0) = ResourceReader.ReadInt32(84892))
-      ExtraCharges.Apply(btnAbort, If(bEnabled, 1, 0) = ResourceReader.ReadInt32(84896))
-      ExtraCharges.Apply(btnDelete, If(bEnabled, 1, 0) = ResourceReader.ReadInt32(84900))
-      ExtraCharges.Apply(btnRefresh, If(bEnabled, 1, 0) = ResourceReader.ReadInt32(84904))
+      EnabledStateSetter.Apply(btnSave, If(bEnabled, 1, 0) = ResourceReader.ReadInt32(84892))
+      EnabledStateSetter.Apply(btnAbort, If(bEnabled, 1, 0) = ResourceReader.ReadInt32(84896))
+      EnabledStateSetter.Apply(btnDelete, If(bEnabled, 1, 0) = ResourceReader.ReadInt32(84900))
+      EnabledStateSetter.Apply(btnRefresh, If(bEnabled, 1, 0) = ResourceReader.ReadInt32(84904))
       ' The entry box is cleared on every state change, whichever way the flag goes.
       SlotHolder075.Apply(txtEntry, "")
 

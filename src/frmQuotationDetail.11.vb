@@ -14,7 +14,7 @@ Partial Public Class frmQuotationDetail
 
     Private Sub RefreshControlStates(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSelection.CheckedChanged
         Dim h As Integer
-        If Not BoolConverter.Invoke(chkSelection) OrElse Not LotTracking.Invoke(chkSelection) Then
+        If Not BoolConverter.Invoke(chkSelection) OrElse Not EnabledStateReader.Invoke(chkSelection) Then
             h = ResourceReader.ReadInt32(100820)
         Else
             h = ResourceReader.ReadInt32(100824)

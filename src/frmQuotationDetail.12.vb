@@ -19,7 +19,7 @@ Partial Public Class frmQuotationDetail
         ' These calls run before the query, so when no row matches pCode the loop never runs and
         ' the fields keep whatever state these calls leave.
         TextResetter.Invoke(cboLookup)
-        ValueAssigner.Invoke(cboLookup, "")
+        ControlTagSetter.Invoke(cboLookup, "")
         TextResetter.Invoke(txtTitle)
         TextResetter.Invoke(txtReference)
         TextResetter.Invoke(txtAddress)
@@ -52,7 +52,7 @@ Partial Public Class frmQuotationDetail
             While DataReaderAdvancer.Invoke(oData)
 
                 SlotHolder075.Invoke(cboLookup, SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14163))))
-                ValueAssigner.Invoke(cboLookup, ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14184)))))
+                ControlTagSetter.Invoke(cboLookup, ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(14184)))))
                 SlotHolder075.Invoke(txtReference, SelfHolder134.Invoke(Holder08.Invoke(oData, StringTable2.GetString(32563))))
 
                 ' The title takes one of three shapes. When this test on column 32635 fails, only
@@ -193,9 +193,9 @@ Partial Public Class frmQuotationDetail
         Catch exp As Exception
             ' The exception is handled here and not rethrown; fields already written from earlier
             ' rows, or earlier in the current row, keep their values.
-            NavigationBar.Execute(exp)
-            Dim dlgResult As DialogResult = CashDrawerLog.Execute(ExceptionMessageReader.Invoke(exp))
-            FilterPanel.Execute()
+            ProjectErrorSetter.Invoke(exp)
+            Dim dlgResult As DialogResult = MessageShower.Invoke(ExceptionMessageReader.Invoke(exp))
+            ErrorClearer.Invoke()
         Finally
             If oData IsNot Nothing Then
                 ReaderCloser.Invoke(oData)

@@ -44,9 +44,9 @@ Partial Public Class frmQuotationDetail
             ' The three columns are looked up by name through entries 9027, 18436 and 18595.
             ' Each one gets its own flag, so their states can differ from one another and from
             ' the text fields.
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103692) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103696) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103700) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103692) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103696) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103700) <> 0)
             grid = Support.DataGridViewXHolder.Grid
             ' Only the ticked branch ends with this call on the first field. Totals are not
             ' recalculated in this branch.
@@ -79,9 +79,9 @@ Partial Public Class frmQuotationDetail
             Support.EditableFlagSetter.Invoke(txtField4, Support.ResourceReader.ReadInt32(103752) <> 0)
             Support.EditableFlagSetter.Invoke(txtField5, Support.ResourceReader.ReadInt32(103756) <> 0)
             Dim grid As DataGridViewX = dgvItemList
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103760) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103764) <> 0)
-            Support.OpeningBalance.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103768) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(9027)), Support.ResourceReader.ReadInt32(103760) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18436)), Support.ResourceReader.ReadInt32(103764) <> 0)
+            Support.ColumnReadOnlySetter.Invoke(Support.ColumnByNameGetter.Invoke(Support.GridColumnsGetter.Invoke(grid), Support.StringTable2.GetString(18595)), Support.ResourceReader.ReadInt32(103768) <> 0)
             grid = Support.DataGridViewXHolder.Grid
             ' Totals are recalculated last, so they read the amounts only after this branch
             ' has reformatted them.
@@ -94,7 +94,7 @@ Partial Public Class frmQuotationDetail
         ' already matched. When either test holds, the field is seeded with the format entry
         ' itself, so the next line always converts that seeded text instead of an empty or
         ' zero entry.
-        If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtField1), "", Support.ResourceReader.ReadInt32(103772) <> 0) = Support.ResourceReader.ReadInt32(103776) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtField1)) = Support.ResourceReader.ReadInt32(103780) Then Support.SlotHolder075.Invoke(txtField1, Support.StringTable2.GetString(10638))
+        If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtField1), "", Support.ResourceReader.ReadInt32(103772) <> 0) = Support.ResourceReader.ReadInt32(103776) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtField1)) = Support.ResourceReader.ReadInt32(103780) Then Support.SlotHolder075.Invoke(txtField1, Support.StringTable2.GetString(10638))
         ' This runs whether or not the field was seeded, so a typed value is normalised to the
         ' same format too.
         Support.SlotHolder075.Invoke(txtField1, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField1)), Support.StringTable2.GetString(10638)))
@@ -102,13 +102,13 @@ Partial Public Class frmQuotationDetail
 
     Private Sub ApplySecondFieldDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtField2.Leave
         ' Same rule as the first field, with its own flag offsets.
-        If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtField2), "", Support.ResourceReader.ReadInt32(103784) <> 0) = Support.ResourceReader.ReadInt32(103788) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtField2)) = Support.ResourceReader.ReadInt32(103792) Then Support.SlotHolder075.Invoke(txtField2, Support.StringTable2.GetString(10638))
+        If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtField2), "", Support.ResourceReader.ReadInt32(103784) <> 0) = Support.ResourceReader.ReadInt32(103788) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtField2)) = Support.ResourceReader.ReadInt32(103792) Then Support.SlotHolder075.Invoke(txtField2, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtField2, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField2)), Support.StringTable2.GetString(10638)))
     End Sub
 
     Private Sub ApplyThirdFieldDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtField3.Leave
         ' Same rule as the first field, with its own flag offsets.
-        If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtField3), "", Support.ResourceReader.ReadInt32(103796) <> 0) = Support.ResourceReader.ReadInt32(103800) Or Support.ReportExporter.Invoke(Support.Holder045.Invoke(txtField3)) = Support.ResourceReader.ReadInt32(103804) Then Support.SlotHolder075.Invoke(txtField3, Support.StringTable2.GetString(10638))
+        If Support.SlotHolder106.Run(Support.Holder045.Invoke(txtField3), "", Support.ResourceReader.ReadInt32(103796) <> 0) = Support.ResourceReader.ReadInt32(103800) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtField3)) = Support.ResourceReader.ReadInt32(103804) Then Support.SlotHolder075.Invoke(txtField3, Support.StringTable2.GetString(10638))
         Support.SlotHolder075.Invoke(txtField3, Support.SlotHolder026.Run(Support.DoubleConverter.Run(Support.Holder045.Invoke(txtField3)), Support.StringTable2.GetString(10638)))
     End Sub
 

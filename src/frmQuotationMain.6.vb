@@ -40,7 +40,7 @@ Partial Public Class frmQuotationMain
         Try
             ' The value read from resultGridView is kept in _cachedTotal, and the checks that
             ' follow decide whether the detail opens.
-            _cachedTotal = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(resultGridView, FocusedRowHandleReader.Invoke(resultGridView), CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(205762)))))
+            _cachedTotal = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(resultGridView, FocusedRowHandleReader.Invoke(resultGridView), CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(205762)))))
             ' Or evaluates both sides, so the comparison runs even when the first check already
             ' passes.
             If NothingChecker.InvokeShared(_cachedTotal) Or If(_cachedTotal > ConstantTable.ReadInt32(106596), 1, 0) = ConstantTable.ReadInt32(106600) Then
@@ -92,7 +92,7 @@ Partial Public Class frmQuotationMain
     End Sub
 
     Private Sub OnFormKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        If CInt(PurchaseLedger.Invoke(e)) = ConstantTable.ReadInt32(106692) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ConstantTable.ReadInt32(106692) Then
             HandleEmptyClick(sender, e)
             KeyHandledSetter.Invoke(e, ConstantTable.ReadInt32(106696) <> 0)
         End If
@@ -100,13 +100,13 @@ Partial Public Class frmQuotationMain
 
     Private Sub OnRefreshGrid(sender As Object, e As EventArgs)
         GridRefresher.Invoke(resultGridView)
-        CostCenters.Invoke(QuantityRounder.Invoke(resultGridView))
+        ListClearer.Invoke(GroupSummaryGetter.Invoke(resultGridView))
         ' This handler always binds the item table, whatever the state of itemWiseCheck.
         GridBinder.Invoke(resultGrid, BuildItemTable(ConstantTable.ReadInt32(106700) <> 0, ConstantTable.ReadInt32(106704)))
         ConfigureGridColumns()
         BuildGroupSummaries()
-        ExtraCharges.Invoke(firstOptionItem, ConstantTable.ReadInt32(106708) <> 0)
-        ExtraCharges.Invoke(secondOptionItem, ConstantTable.ReadInt32(106712) <> 0)
+        EnabledStateSetter.Invoke(firstOptionItem, ConstantTable.ReadInt32(106708) <> 0)
+        EnabledStateSetter.Invoke(secondOptionItem, ConstantTable.ReadInt32(106712) <> 0)
         ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106716) <> 0)
     End Sub
 
@@ -126,9 +126,9 @@ Partial Public Class frmQuotationMain
         End If
         BuildGroupSummaries()
         GridRefresher.Invoke(resultGridView)
-        CostCenters.Invoke(QuantityRounder.Invoke(resultGridView))
-        ExtraCharges.Invoke(firstOptionItem, ConstantTable.ReadInt32(106732) <> 0)
-        ExtraCharges.Invoke(secondOptionItem, ConstantTable.ReadInt32(106736) <> 0)
+        ListClearer.Invoke(GroupSummaryGetter.Invoke(resultGridView))
+        EnabledStateSetter.Invoke(firstOptionItem, ConstantTable.ReadInt32(106732) <> 0)
+        EnabledStateSetter.Invoke(secondOptionItem, ConstantTable.ReadInt32(106736) <> 0)
         ' This is the same column name that the first summary item uses.
         GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106740))
         ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(121719)), ConstantTable.ReadInt32(106744) <> 0)
@@ -137,7 +137,7 @@ Partial Public Class frmQuotationMain
         SummaryFieldNameSetter.Invoke(summaryItem, StringTable2.GetString(121719))
         SummaryTypeSetter.Invoke(summaryItem, CType(ConstantTable.ReadInt32(106752), SummaryItemType))
         SummaryDisplayFormatSetter.Invoke(summaryItem, StringTable2.GetString(31885))
-        Dim firstIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(resultGridView), summaryItem)
+        Dim firstIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(resultGridView), summaryItem)
         footerItem = GroupSummaryItemFactory.Invoke()
         SummaryFieldNameSetter.Invoke(footerItem, StringTable2.GetString(27584))
         SummaryTypeSetter.Invoke(footerItem, CType(ConstantTable.ReadInt32(106756), SummaryItemType))
@@ -145,7 +145,7 @@ Partial Public Class frmQuotationMain
         ' The second item is linked to the column looked up by the same name its field was given
         ' above.
         GroupFooterColumnSetter.Invoke(footerItem, CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(27584)))
-        Dim secondIndex As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(resultGridView), footerItem)
+        Dim secondIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(resultGridView), footerItem)
     End Sub
 
 End Class

@@ -7,9 +7,9 @@ Partial Public Class frmReceivedDetail
     ''' one's value wins. CByte raises OverflowException for values outside 0 to 255.
     ''' </summary>
     Public Function CheckPaperTemplate() As Byte
-        If LotTracking.Invoke(_comboBoxSecond) = True Then
+        If EnabledStateReader.Invoke(_comboBoxSecond) = True Then
             Return CByte(ReceiptHolder.Invoke(_comboBoxSecond))
-        ElseIf LotTracking.Invoke(_comboBoxThird) = True Then
+        ElseIf EnabledStateReader.Invoke(_comboBoxThird) = True Then
             Return CByte(ReceiptHolder.Invoke(_comboBoxThird))
         Else
             Return CByte(ResourceReader.ReadInt32(119676))
@@ -36,7 +36,7 @@ Partial Public Class frmReceivedDetail
         DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(18980), SelfHolder007.Apply(RecordStore.Defaults.RecordId))
         Dim bytNumber As Byte
         Dim strPrefix, strValue, strYear As String
-        Dim dt As DataTable = DataAccess.Invoke(_database, DatabaseModule.SqlText, StringTable2.GetString(53713), StringTable2.GetString(53920), StringTable2.GetString(54113), StringTable2.GetString(54395))
+        Dim dt As DataTable = NumberingSetupReader.Invoke(_database, DatabaseModule.SqlText, StringTable2.GetString(53713), StringTable2.GetString(53920), StringTable2.GetString(54113), StringTable2.GetString(54395))
         strValue = SelfHolder134.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(dt), ResourceReader.ReadInt32(119708)), ResourceReader.ReadInt32(119712)))
         strPrefix = ""
         Dim intYear As Integer
@@ -109,7 +109,7 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnDescriptionKeyDown(sender As Object, e As KeyEventArgs) Handles txtDetail.KeyDown
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(119800) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(119800) Then
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(119804) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else

@@ -8,7 +8,7 @@ Partial Public Class frmReceivedDetail
     Private Sub OnSaveClicked(sender As Object, e As EventArgs) Handles btnSave.Click
         ' VB's Or does not short-circuit, so all three checks on txtReceivedNo run every time,
         ' even after the first one has already marked it invalid.
-        Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedNo), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or NothingChecker.Execute(Holder045.Invoke(txtReceivedNo)) Or ReportExporter.Invoke(Holder045.Invoke(txtReceivedNo)) = ResourceReader.ReadInt32(120108)
+        Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedNo), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or NothingChecker.Execute(Holder045.Invoke(txtReceivedNo)) Or TextLengthReader.Invoke(Holder045.Invoke(txtReceivedNo)) = ResourceReader.ReadInt32(120108)
         If isInvalid Then
 
             Dim answer As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
@@ -78,14 +78,14 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnKeyDownAccept(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120144) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120144) Then
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(120148) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownCancel(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120152) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120152) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120156) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
@@ -101,7 +101,7 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnKeyDownNext(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120168) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120168) Then
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(120172) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
@@ -115,7 +115,7 @@ Partial Public Class frmReceivedDetail
     ''' not match, so it acts on all key presses and not just the configured one.
     ''' </summary>
     Private Sub OnKeyDownPrevious(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120176) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120176) Then
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(120180) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
@@ -187,42 +187,42 @@ Partial Public Class frmReceivedDetail
     ''' other keys.
     ''' </summary>
     Private Sub OnKeyDownClose(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120244) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120244) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120248) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownSearch(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120252) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120252) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120256) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownRefresh(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120260) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120260) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120264) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownFind(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120268) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120268) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120272) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownInsert(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120276) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120276) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120280) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If
     End Sub
 
     Private Sub OnKeyDownHelp(sender As Object, e As KeyEventArgs)
-        If CInt(PurchaseLedger.Invoke(e)) = ResourceReader.ReadInt32(120284) Then
+        If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(120284) Then
             SuppressKeyPressSetter.Invoke(e, ResourceReader.ReadInt32(120288) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         End If

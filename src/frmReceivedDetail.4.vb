@@ -40,14 +40,14 @@ Partial Public Class frmReceivedDetail
                     CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117244)),
                                                   SlotHolder026.Call(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117248)))) + ResourceReader.ReadDouble(117252),
                                                                      StringTable2.GetString(10638)))
-                    amount = ObjectToDoubleConverter.Invoke(StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117260))),
+                    amount = ObjectToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117260))),
                                                                       CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117264)))))
                     cond = CheckedStateReader.Invoke(chkMode)
                     If cond Then
                         CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117268)),
                                                       ValueSubtractor.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117272)))))
                     Else
-                        remaining = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(StockTransfers.Call(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117276)))),
+                        remaining = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117276)))),
                                                                             ResourceReader.ReadInt32(117280)))
                         CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117284)), amount - remaining)
                     End If
@@ -91,7 +91,7 @@ Partial Public Class frmReceivedDetail
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117364)),
                                               StringTable2.GetString(12928))
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117368)),
-                                              StockTransfers.Call(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117372))),
+                                              ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117372))),
                                                                   CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117376)))))
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), CInt(newRowIndex))), ResourceReader.ReadInt32(117380)),
                                               SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18495))))

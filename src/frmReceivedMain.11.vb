@@ -106,8 +106,8 @@ Partial Public Class frmReceivedMain
         ' set after the label text, so that it follows the label's new size.
         ControlLeftSetter.Invoke(picRowCount, ControlLeftReader.Invoke(lblRowCount) + ControlWidthReader.Invoke(lblRowCount) + ResourceReader.ReadInt32(124332))
         RowMultiSelectOptionSetter.Invoke(SelectionOptionsReader.Invoke(gridReceived), ResourceReader.ReadInt32(124336) <> 0)
-        ExtraCharges.Invoke(btnEdit, ResourceReader.ReadInt32(124340) <> 0)
-        ExtraCharges.Invoke(btnDelete, ResourceReader.ReadInt32(124344) <> 0)
+        EnabledStateSetter.Invoke(btnEdit, ResourceReader.ReadInt32(124340) <> 0)
+        EnabledStateSetter.Invoke(btnDelete, ResourceReader.ReadInt32(124344) <> 0)
         Return _receivedTable
     End Function
 

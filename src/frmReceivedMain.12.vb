@@ -25,7 +25,7 @@ Partial Public Class frmReceivedMain
                 Exit Sub
             End If
             GridRefresher.Invoke(Me.gvDetails)
-            CostCenters.Invoke(QuantityRounder.Invoke(Me.gvDetails))
+            ListClearer.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails))
             ShowGroupedColumnsSetter.Invoke(ViewOptionsReader.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124360) <> 0)
             ' Each column setting looks the column up again by name. Renaming a field means
             ' changing every lookup of that name.
@@ -38,7 +38,7 @@ Partial Public Class frmReceivedMain
             ' to the view's summary collection.
             summary1 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(summary1, StringTable2.GetString(235996))
-            Dim summaryIndex1 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary1)
+            Dim summaryIndex1 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary1)
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124380), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             summary2 = GroupSummaryItemFactory.Invoke()
@@ -47,37 +47,37 @@ Partial Public Class frmReceivedMain
             SummaryDisplayFormatSetter.Invoke(summary2, StringTable2.GetString(139273))
             ' Attaches the summary to the grid column that has the same field name.
             GroupFooterColumnSetter.Invoke(summary2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(137844)))
-            Dim summaryIndex2 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary2)
+            Dim summaryIndex2 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary2)
 
             summary3 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(summary3, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(summary3, CType(ResourceReader.ReadInt32(124388), DevExpress.Data.SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(summary3, StringTable2.GetString(139318))
             GroupFooterColumnSetter.Invoke(summary3, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(18436)))
-            Dim summaryIndex3 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), summary3)
+            Dim summaryIndex3 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary3)
         End If
     End Sub
 
     Private Sub SaveAndOpenReport(ByVal sender As Object, ByVal e As EventArgs) Handles ExportExcelItem.Click
         Dim saveDialog As SaveFileDialog
         ' The whole export is skipped when the view check equals the stored value. The
-        ' ExtraCharges calls are skipped with it.
+        ' EnabledStateSetter calls are skipped with it.
         Dim skip As Boolean = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124392)
         If Not skip Then
             Try
                 saveDialog = SaveFileDialogFactory.Execute()
-                ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124396) <> 0)
+                EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124396) <> 0)
                 ' The dialog filter depends on whether the view value is below a stored threshold.
                 skip = PanelRegistry.Invoke(Me.gvDetails) < ResourceReader.ReadInt32(124400)
                 If skip Then
-                    ReorderRules.Invoke(saveDialog, StringTable2.GetString(33764))
+                    FileDialogFilterSetter.Invoke(saveDialog, StringTable2.GetString(33764))
                 Else
-                    ReorderRules.Invoke(saveDialog, StringTable2.GetString(33835))
+                    FileDialogFilterSetter.Invoke(saveDialog, StringTable2.GetString(33835))
                 End If
                 FileDialogTitleSetter.Invoke(saveDialog, StringTable2.GetString(33872))
-                PriceHistory.Invoke(saveDialog, StringTable2.GetString(33909))
+                DefaultExtensionSetter.Invoke(saveDialog, StringTable2.GetString(33909))
                 DialogFileNameSetter.Invoke(saveDialog, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
-                ReportFilter.Invoke(saveDialog, ResourceReader.ReadInt32(124404) <> 0)
+                RestoreDirectorySetter.Invoke(saveDialog, ResourceReader.ReadInt32(124404) <> 0)
                 ' A file is written and opened only for one dialog result. Any other result skips
                 ' both.
                 skip = CInt(DialogShower.Invoke(saveDialog)) = ResourceReader.ReadInt32(124408)
@@ -99,7 +99,7 @@ Partial Public Class frmReceivedMain
                 Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             ' This call is outside the Try, so it runs whether the export succeeded or threw.
-            ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124432) <> 0)
+            EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124432) <> 0)
         End If
     End Sub
 
@@ -109,20 +109,20 @@ Partial Public Class frmReceivedMain
         Dim printSystem As DevExpress.XtraPrinting.PrintingSystem
         Dim skip As Boolean = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124436)
         If Not skip Then
-            ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124440) <> 0)
+            EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124440) <> 0)
             Try
             saveDialog = SaveFileDialogFactory.Execute()
-            ReorderRules.Invoke(saveDialog, StringTable2.GetString(33925))
+            FileDialogFilterSetter.Invoke(saveDialog, StringTable2.GetString(33925))
             FileDialogTitleSetter.Invoke(saveDialog, StringTable2.GetString(33968))
-            PriceHistory.Invoke(saveDialog, StringTable2.GetString(34003))
+            DefaultExtensionSetter.Invoke(saveDialog, StringTable2.GetString(34003))
             DialogFileNameSetter.Invoke(saveDialog, StringDateHelpers.NormalizeText(StartupPathGetter.Invoke()))
-            ReportFilter.Invoke(saveDialog, ResourceReader.ReadInt32(124444) <> 0)
+            RestoreDirectorySetter.Invoke(saveDialog, ResourceReader.ReadInt32(124444) <> 0)
             skip = CInt(DialogShower.Invoke(saveDialog)) = ResourceReader.ReadInt32(124448)
             If skip Then
                 ' The view setting is applied before the printing system is created.
-                PrintAutoWidthSetter.Invoke(ControlAccessor.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124452) <> 0)
+                PrintAutoWidthSetter.Invoke(PrintOptionsReader.Invoke(Me.gvDetails), ResourceReader.ReadInt32(124452) <> 0)
                 printSystem = PrintingSystemFactory.Execute()
-                printLink = ListItemFactory.Run(printSystem)
+                printLink = PrintLinkFactory.Execute(printSystem)
                 ' gcDetails is attached to the link before PrintLinkDocumentCreator and the export call use
                 ' it.
                 PrintLinkComponentSetter.Invoke(printLink, Me.gcDetails)
@@ -136,7 +136,7 @@ Partial Public Class frmReceivedMain
             Catch ex As Exception
                 Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
-            ExtraCharges.Invoke(Me.grpMain, ResourceReader.ReadInt32(124456) <> 0)
+            EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124456) <> 0)
         End If
     End Sub
 
@@ -149,7 +149,7 @@ Partial Public Class frmReceivedMain
             ConfigureGridColumns2()
             WindowLayoutPerformer.Invoke(Me)
             GridRefresher.Invoke(Me.gvDetails)
-            CostCenters.Invoke(QuantityRounder.Invoke(Me.gvDetails))
+            ListClearer.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails))
             GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(11681)), ResourceReader.ReadInt32(124468))
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124472), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
@@ -159,14 +159,14 @@ Partial Public Class frmReceivedMain
             SummaryFieldNameSetter.Invoke(gridsum1, StringTable2.GetString(235996))
             SummaryTypeSetter.Invoke(gridsum1, CType(ResourceReader.ReadInt32(124476), DevExpress.Data.SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(gridsum1, StringTable2.GetString(31885))
-            Dim summaryIndex1 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum1)
+            Dim summaryIndex1 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), gridsum1)
 
             Dim gridsum2 As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(gridsum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(gridsum2, CType(ResourceReader.ReadInt32(124480), DevExpress.Data.SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(gridsum2, StringTable2.GetString(31930))
             GroupFooterColumnSetter.Invoke(gridsum2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(27584)))
-            Dim summaryIndex2 As Integer = GroupSummaryItemAdder.Invoke(QuantityRounder.Invoke(Me.gvDetails), gridsum2)
+            Dim summaryIndex2 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), gridsum2)
         End If
     End Sub
 

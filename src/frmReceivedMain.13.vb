@@ -86,8 +86,8 @@ Partial Public Class frmReceivedMain
         ' the count text is set on the line above.
         ControlLeftSetter.Invoke(lblBesideCount, ControlLeftReader.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(124596))
         RowMultiSelectOptionSetter.Invoke(SelectionOptionsReader.Invoke(grdReceived), ResourceReader.ReadInt32(124600) <> 0)
-        ExtraCharges.Invoke(ctlFirstOption, ResourceReader.ReadInt32(124604) <> 0)
-        ExtraCharges.Invoke(ctlSecondOption, ResourceReader.ReadInt32(124608) <> 0)
+        EnabledStateSetter.Invoke(ctlFirstOption, ResourceReader.ReadInt32(124604) <> 0)
+        EnabledStateSetter.Invoke(ctlSecondOption, ResourceReader.ReadInt32(124608) <> 0)
         ' The returned table is the same instance kept in _receivedTable.
         Return _receivedTable
     End Function

@@ -17,8 +17,8 @@ Partial Public Class frmReceivedMain
             MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), ResourceReader.ReadInt32(123540), ResourceReader.ReadInt32(123544)) : Exit Sub
         End If
         Try
-            RecID = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(CriteriaBuilder.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(241398)))))
-            VNo = SelfHolder134.Invoke(CriteriaBuilder.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(235954))))
+            RecID = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(241398)))))
+            VNo = SelfHolder134.Invoke(RowCellValueReader.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(235954))))
             ' A record id equal to the stored value stops here, so no count query, prompt or
             ' statement runs.
             If RecID = ResourceReader.ReadInt32(123548) Then Exit Sub
@@ -51,7 +51,7 @@ Partial Public Class frmReceivedMain
                     ' Each row read gives one statement built from five parts, the last one empty.
                     SqlParts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(123592))
                     SqlParts(ResourceReader.ReadInt32(123596)) = StringTable2.GetString(32342)
-                    SqlParts(ResourceReader.ReadInt32(123600)) = StaffRoster.Execute(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
+                    SqlParts(ResourceReader.ReadInt32(123600)) = AmountToTextConverter.Invoke(DoubleConverter.Execute(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(18436)))))
                     SqlParts(ResourceReader.ReadInt32(123604)) = StringTable2.GetString(32439)
                     SqlParts(ResourceReader.ReadInt32(123608)) = SlotHolder009.Execute(ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(24248)))))
                     SqlParts(ResourceReader.ReadInt32(123612)) = ""
@@ -69,7 +69,7 @@ Partial Public Class frmReceivedMain
                     SqlStatementRunner.Invoke(_database, StrSQL)
                     ModalDialogShower.Invoke(ReportContext.ActiveDocument.ReceiptForm)
                 End If
-                BarcodeLabels.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived))
+                GridViewRowDeleter.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived))
                 ControlTextWriter.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(PanelRegistry.Invoke(gvReceived)), StringTable2.GetString(29550)))
                 ' lblCountTail is placed from two measures of lblCount plus a fixed offset, so it
                 ' moves when the count text changes.

@@ -21,7 +21,7 @@ Partial Public Class frmSearchCustomer
             Dim isMatch As Boolean
             ' The two outcomes of the searchType test build the same label shapes. They differ
             ' only in which separator strings sit between the parts.
-            If If(MemoryPool.Invoke(searchType) = ResourceReader.ReadDouble(128716), 1, 0) = ResourceReader.ReadInt32(128724) Then
+            If If(LeadingNumberReader.Invoke(searchType) = ResourceReader.ReadDouble(128716), 1, 0) = ResourceReader.ReadInt32(128724) Then
                 ' The both-names check runs first, so a row where both names pass always gets the
                 ' full seven-part label. The single-name checks are only reached after this one
                 ' fails.
@@ -152,7 +152,7 @@ Partial Public Class frmSearchCustomer
     Private Sub HandleSearchKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' Only one key runs the search. PerformSearch receives the event before KeyHandledSetter
         ' changes it.
-        If PurchaseLedger.Run(e) = ResourceReader.ReadInt32(129096) Then
+        If KeyCodeReader.Invoke(e) = ResourceReader.ReadInt32(129096) Then
             Me.PerformSearch(BoxedValueCopier.Invoke(sender), e)
             KeyHandledSetter.Invoke(e, ResourceReader.ReadInt32(129100) <> 0)
         End If
@@ -175,7 +175,7 @@ Partial Public Class frmSearchCustomer
         col = CypressHolder.Run(UnitHolder.Run(GridView3), StringTable2.GetString(14163))
         SummaryTypeSetter.Run(ColumnSummaryItemGetter.Invoke(col), CType(ResourceReader.ReadInt32(129112), SummaryItemType))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(col), StringTable2.GetString(31559))
-        Dim summaryItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(QuantityRounder.Run(GridView3), CType(ResourceReader.ReadInt32(129116), SummaryItemType), StringTable2.GetString(14163))
+        Dim summaryItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(GridView3), CType(ResourceReader.ReadInt32(129116), SummaryItemType), StringTable2.GetString(14163))
     End Sub
 
     Private Sub HandleGroupChange(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -138,17 +138,17 @@ Partial Public Class frmStartControl
 
     Private Sub ShowCustomerForm(sender As Object, e As EventArgs) Handles TileCustomer.Click
         AppFlags.IsNavigating = ResourceReader.ReadInt32(134400) <> 0
-        ' An already open customer screen is reused and only docked again. AboutBox and
+        ' An already open customer screen is reused and only docked again. MdiParentSetter and
         ' WindowShower run only for a new instance.
-        If ReminderQueue.Run().OfType(Of frmCustomer)().Any() Then
+        If OpenFormsGetter.Invoke().OfType(Of frmCustomer)().Any() Then
             Dim customerForm As frmCustomer = ReportContext.ActiveDocument.frmCustomer
             Dim focused As Boolean = Holder043.Invoke(customerForm)
-            TerminalLock.Invoke(customerForm, CType(ResourceReader.ReadInt32(134404), DockStyle))
+            DockSetter.Invoke(customerForm, CType(ResourceReader.ReadInt32(134404), DockStyle))
             customerForm = CustomerFormHolder.Value
         Else
             Dim newCustomerForm As frmCustomer = ReportContext.ActiveDocument.frmCustomer
-            AboutBox.Invoke(newCustomerForm, ReportContext.ActiveDocument.frmMain)
-            TerminalLock.Invoke(newCustomerForm, CType(ResourceReader.ReadInt32(134408), DockStyle))
+            MdiParentSetter.Invoke(newCustomerForm, ReportContext.ActiveDocument.frmMain)
+            DockSetter.Invoke(newCustomerForm, CType(ResourceReader.ReadInt32(134408), DockStyle))
             WindowShower.Invoke(newCustomerForm)
             newCustomerForm = CustomerFormHolder.Value
         End If
@@ -157,15 +157,15 @@ Partial Public Class frmStartControl
     Private Sub ShowEmployeeForm(sender As Object, e As EventArgs) Handles TileEmployee.Click
         AppFlags.IsNavigating = ResourceReader.ReadInt32(134412) <> 0
         ' Same reuse-or-create steps as the customer screen, for the employee screen.
-        If ReminderQueue.Run().OfType(Of frmEmployee)().Any() Then
+        If OpenFormsGetter.Invoke().OfType(Of frmEmployee)().Any() Then
             Dim employeeForm As frmEmployee = ReportContext.ActiveDocument.frmEmployee
             Dim focused As Boolean = Holder043.Invoke(employeeForm)
-            TerminalLock.Invoke(employeeForm, CType(ResourceReader.ReadInt32(134416), DockStyle))
+            DockSetter.Invoke(employeeForm, CType(ResourceReader.ReadInt32(134416), DockStyle))
             employeeForm = EmployeeFormHolder.Value
         Else
             Dim newEmployeeForm As frmEmployee = ReportContext.ActiveDocument.frmEmployee
-            AboutBox.Invoke(newEmployeeForm, ReportContext.ActiveDocument.frmMain)
-            TerminalLock.Invoke(newEmployeeForm, CType(ResourceReader.ReadInt32(134420), DockStyle))
+            MdiParentSetter.Invoke(newEmployeeForm, ReportContext.ActiveDocument.frmMain)
+            DockSetter.Invoke(newEmployeeForm, CType(ResourceReader.ReadInt32(134420), DockStyle))
             WindowShower.Invoke(newEmployeeForm)
             newEmployeeForm = EmployeeFormHolder.Value
         End If
@@ -174,15 +174,15 @@ Partial Public Class frmStartControl
     Private Sub ShowProductForm(sender As Object, e As EventArgs) Handles TileProduct.Click
         AppFlags.IsNavigating = ResourceReader.ReadInt32(134424) <> 0
         ' Same reuse-or-create steps as the customer screen, for the product screen.
-        If ReminderQueue.Run().OfType(Of frmProduct)().Any() Then
+        If OpenFormsGetter.Invoke().OfType(Of frmProduct)().Any() Then
             Dim productForm As frmProduct = ReportContext.ActiveDocument.frmProduct
             Dim focused As Boolean = Holder043.Invoke(productForm)
-            TerminalLock.Invoke(productForm, CType(ResourceReader.ReadInt32(134428), DockStyle))
+            DockSetter.Invoke(productForm, CType(ResourceReader.ReadInt32(134428), DockStyle))
             productForm = ProductFormHolder.ProductForm
         Else
             Dim newProductForm As frmProduct = ReportContext.ActiveDocument.frmProduct
-            AboutBox.Invoke(newProductForm, ReportContext.ActiveDocument.frmMain)
-            TerminalLock.Invoke(newProductForm, CType(ResourceReader.ReadInt32(134432), DockStyle))
+            MdiParentSetter.Invoke(newProductForm, ReportContext.ActiveDocument.frmMain)
+            DockSetter.Invoke(newProductForm, CType(ResourceReader.ReadInt32(134432), DockStyle))
             WindowShower.Invoke(newProductForm)
             newProductForm = ProductFormHolder.ProductForm
         End If
@@ -193,25 +193,25 @@ Partial Public Class frmStartControl
         Dim invoiceMain, newInvoiceMain As frmInvoiceMain
         ' The detail screen is checked before the main invoice screen, so an open detail screen
         ' wins over the main one. A new detail screen is never created from here.
-        Dim isOpen As Boolean = ReminderQueue.Run().OfType(Of frmInvoiceDetail)().Any()
+        Dim isOpen As Boolean = OpenFormsGetter.Invoke().OfType(Of frmInvoiceDetail)().Any()
         If isOpen Then
             invoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
             Dim detailFocused As Boolean = Holder043.Invoke(invoiceDetail)
-            TerminalLock.Invoke(invoiceDetail, CType(ResourceReader.ReadInt32(134436), DockStyle))
+            DockSetter.Invoke(invoiceDetail, CType(ResourceReader.ReadInt32(134436), DockStyle))
             invoiceDetail = InvoiceDetailFormHolder.Form
         Else
             ' Only when neither invoice screen is open is a new main screen created, given frmMain
-            ' through AboutBox and docked.
-            isOpen = ReminderQueue.Run().OfType(Of frmInvoiceMain)().Any()
+            ' through MdiParentSetter and docked.
+            isOpen = OpenFormsGetter.Invoke().OfType(Of frmInvoiceMain)().Any()
             If isOpen Then
                 invoiceMain = ReportContext.ActiveDocument.frmInvoiceMain
                 Dim mainFocused As Boolean = Holder043.Invoke(invoiceMain)
-                TerminalLock.Invoke(invoiceMain, CType(ResourceReader.ReadInt32(134440), DockStyle))
+                DockSetter.Invoke(invoiceMain, CType(ResourceReader.ReadInt32(134440), DockStyle))
                 invoiceMain = InvoiceMainFormHolder.Value
             Else
                 newInvoiceMain = ReportContext.ActiveDocument.frmInvoiceMain
-                AboutBox.Invoke(newInvoiceMain, ReportContext.ActiveDocument.frmMain)
-                TerminalLock.Invoke(newInvoiceMain, CType(ResourceReader.ReadInt32(134444), DockStyle))
+                MdiParentSetter.Invoke(newInvoiceMain, ReportContext.ActiveDocument.frmMain)
+                DockSetter.Invoke(newInvoiceMain, CType(ResourceReader.ReadInt32(134444), DockStyle))
                 WindowShower.Invoke(newInvoiceMain)
                 newInvoiceMain = InvoiceMainFormHolder.Value
             End If

@@ -14,21 +14,21 @@ Partial Class frmSupplier
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = supplierView
         ' A stored integer becomes a flag by "<> 0", so any nonzero value, not just 1, turns the
         ' option on.
-        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(139552) <> 0)
+        ColumnAutoWidthSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(139552) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(139556) <> 0)
         FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(139560) <> 0)
-        TableOrders.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(139564) <> 0)
+        ColumnMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(139564) <> 0)
         ' Everything from here applies to GridView2, not to the view taken from grdSupplier.
         Dim deletedView As DevExpress.XtraGrid.Views.Grid.GridView = GridView2
-        AutoWidthSetter.Invoke(deletedView, ResourceReader.ReadInt32(139568))
-        ImportReader.Invoke(deletedView, ResourceReader.ReadInt32(139572))
+        IndicatorWidthSetter.Invoke(deletedView, ResourceReader.ReadInt32(139568))
+        GridViewRowHeightSetter.Invoke(deletedView, ResourceReader.ReadInt32(139572))
         ' All fonts share the family from string 538. They differ only in the size read here and,
         ' for these two, the style.
         Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139576), CType(ResourceReader.ReadInt32(139580), System.Drawing.FontStyle)))
         Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139584), CType(ResourceReader.ReadInt32(139588), System.Drawing.FontStyle)))
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139592)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139596)))
-        Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139600)))
+        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139600)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(deletedView), ResourceReader.ReadInt32(139604) <> 0)
         ' CType to an enum does not range-check, so an out-of-range stored integer is passed
         ' through unchanged.
@@ -37,7 +37,7 @@ Partial Class frmSupplier
         HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(deletedView), CType(ResourceReader.ReadInt32(139616), DevExpress.Utils.DefaultBoolean))
         RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(deletedView), ResourceReader.ReadInt32(139620) <> 0)
         FocusRectStyleSetter.Invoke(deletedView, CType(ResourceReader.ReadInt32(139624), DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle))
-        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView))), ResourceReader.ReadInt32(139628) <> 0)
+        UseFontSetter.Invoke(AppearanceOptionsReader.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView))), ResourceReader.ReadInt32(139628) <> 0)
         FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(deletedView), ResourceReader.ReadInt32(139632) <> 0)
     End Sub
 End Class

@@ -8,42 +8,42 @@ Partial Public Class frmSupplier
 
     Private Sub InitializeGridColumns()
         Dim column As GridColumn = GridColumnFactory.Invoke()
-        CostCenters.Invoke(UnitHolder.Invoke(BodyMasterView1))
+        ListClearer.Invoke(UnitHolder.Invoke(BodyMasterView1))
 
         ' This first column gets the same string for both calls and skips ColumnFieldNameSetter; every
         ' later block passes ColumnFieldNameSetter that same string and gives ProtectedSelfHolder090 a
         ' separate one.
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232376))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232376))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(232376))
         ' CType from Integer to an enum does not check the value, so a stored number outside
         ' UnboundColumnType is accepted and kept as an undefined member.
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140044), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140044), DevExpress.Data.UnboundColumnType))
         Dim columnIndex As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(BodyMasterView1), column)
         ' Any nonzero stored value counts as True, so 2 or -1 behave the same as 1.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140048) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232355))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232355))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(232355))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(271471))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140052), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140052), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140056) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232397))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232397))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(232397))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(32590))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140060), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140060), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140064) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232424))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(232424))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(232424))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(271514))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140068), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140068), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140072) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(174947))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(174947))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(174947))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(12258))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140076), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140076), DevExpress.Data.UnboundColumnType))
         Dim mainView, view, masterView As GridView
         ' ModeFlag is turned into 1 or 0 and compared with a stored integer, so the stored value
         ' must be exactly 0 or 1. For example, ModeFlag True with a stored 1 takes the 140084
@@ -55,16 +55,16 @@ Partial Public Class frmSupplier
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140088) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53461))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53461))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53461))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(67197))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140092), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140092), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140096) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53476))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53476))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53476))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(68393))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140100), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140100), DevExpress.Data.UnboundColumnType))
         ' Same mode check as the earlier column, but it reads its own stored value, so each column
         ' can switch visibility on a different mode.
         matches = If(AppFlags.ModeFlag, 1, 0) = ResourceReader.ReadInt32(140104)
@@ -74,16 +74,16 @@ Partial Public Class frmSupplier
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140112) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53512))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53512))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53512))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44533))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140116), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140116), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140120) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(68412))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(68412))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(68412))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44430))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140124), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140124), DevExpress.Data.UnboundColumnType))
         ' Each mode-dependent column reads its own stored comparison value, so changing one does
         ' not affect the others.
         matches = If(AppFlags.ModeFlag, 1, 0) = ResourceReader.ReadInt32(140128)
@@ -93,16 +93,16 @@ Partial Public Class frmSupplier
             ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140136) <> 0)
         End If
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53590))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53590))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53590))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44375))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140140), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140140), DevExpress.Data.UnboundColumnType))
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140144) <> 0)
 
-        column = PaymentTerminal.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53628))
+        column = FieldColumnAdder.Invoke(UnitHolder.Invoke(BodyMasterView1), StringTable2.GetString(53628))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(53628))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(44755))
-        ScaleReader.Invoke(column, CType(ResourceReader.ReadInt32(140148), DevExpress.Data.UnboundColumnType))
+        UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140148), DevExpress.Data.UnboundColumnType))
         ' This is the last mode-dependent column; it follows the same 0/1 comparison as the
         ' others.
         matches = If(AppFlags.ModeFlag, 1, 0) = ResourceReader.ReadInt32(140152)
@@ -117,24 +117,24 @@ Partial Public Class frmSupplier
         mainView = GridViewDirectCaster.CastToGridView(MainViewGetter.Invoke(BodyGridControl))
         DefaultAppearanceFontSetter.Create(SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140164)))
         view = mainView
-        DeliveryRoutes.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(140168) <> 0)
+        ColumnAutoWidthSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(140168) <> 0)
         GroupPanelShowSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(140172) <> 0)
         FooterMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(140176) <> 0)
-        TableOrders.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(140180) <> 0)
+        ColumnMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(view), ResourceReader.ReadInt32(140180) <> 0)
         view = SharedGridViewHolder.Grid
 
         masterView = BodyMasterView1
         ' Every font in this method takes its family from string 538, so changing that one entry
         ' changes all of them. Only this call and the next two also take a stored FontStyle.
         Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140184), CType(ResourceReader.ReadInt32(140188), FontStyle)))
-        AutoWidthSetter.Invoke(masterView, ResourceReader.ReadInt32(140192))
-        ImportReader.Invoke(masterView, ResourceReader.ReadInt32(140196))
+        IndicatorWidthSetter.Invoke(masterView, ResourceReader.ReadInt32(140192))
+        GridViewRowHeightSetter.Invoke(masterView, ResourceReader.ReadInt32(140196))
         Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140200), CType(ResourceReader.ReadInt32(140204), FontStyle)))
         Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140208), CType(ResourceReader.ReadInt32(140212), FontStyle)))
         ' This call and the next two pass only family and size, with no stored style.
         Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140216)))
         Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140220)))
-        Holder032.Invoke(ImageCache.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140224)))
+        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140224)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140228) <> 0)
         ' The WordWrap value is cast without a range check, like the other enum casts here.
         WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), CType(ResourceReader.ReadInt32(140232), WordWrap))
@@ -145,7 +145,7 @@ Partial Public Class frmSupplier
         HorizontalLinesSetter.Invoke(ViewOptionsReader.Invoke(masterView), CType(ResourceReader.ReadInt32(140240), DefaultBoolean))
         RowAutoHeightSetter.Invoke(ViewOptionsReader.Invoke(masterView), ResourceReader.ReadInt32(140244) <> 0)
         FocusRectStyleSetter.Invoke(masterView, CType(ResourceReader.ReadInt32(140248), DrawFocusRectStyle))
-        UseFontSetter.Invoke(BarcodeScanner.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), ResourceReader.ReadInt32(140252) <> 0)
+        UseFontSetter.Invoke(AppearanceOptionsReader.Invoke(EvenRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), ResourceReader.ReadInt32(140252) <> 0)
         FocusedCellAppearanceSetter.Invoke(SelectionOptionsReader.Invoke(masterView), ResourceReader.ReadInt32(140256) <> 0)
         FooterVisibilitySetter.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140260) <> 0)
         ' The GroupFooterShowMode value is cast unchecked, so a stored number must match a member

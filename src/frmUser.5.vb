@@ -95,12 +95,12 @@ Partial Public Class frmUser
     End Sub
 
     Private Sub SetControlsEnabled(ByVal enabled As Boolean)
-        ExtraCharges.Invoke(btnSave, enabled)
-        ExtraCharges.Invoke(btnCancel, enabled)
-        ExtraCharges.Invoke(btnNew, If(enabled, 1, 0) = ResourceReader.ReadInt32(144076))
-        ExtraCharges.Invoke(btnEdit, If(enabled, 1, 0) = ResourceReader.ReadInt32(144080))
-        ExtraCharges.Invoke(btnDelete, If(enabled, 1, 0) = ResourceReader.ReadInt32(144084))
-        ExtraCharges.Invoke(btnClose, If(enabled, 1, 0) = ResourceReader.ReadInt32(144088))
+        EnabledStateSetter.Invoke(btnSave, enabled)
+        EnabledStateSetter.Invoke(btnCancel, enabled)
+        EnabledStateSetter.Invoke(btnNew, If(enabled, 1, 0) = ResourceReader.ReadInt32(144076))
+        EnabledStateSetter.Invoke(btnEdit, If(enabled, 1, 0) = ResourceReader.ReadInt32(144080))
+        EnabledStateSetter.Invoke(btnDelete, If(enabled, 1, 0) = ResourceReader.ReadInt32(144084))
+        EnabledStateSetter.Invoke(btnClose, If(enabled, 1, 0) = ResourceReader.ReadInt32(144088))
         If (If(enabled, 1, 0) = ResourceReader.ReadInt32(144092)) Then
             SlotHolder075.Invoke(txtUserName, "")
             SlotHolder075.Invoke(txtPassword, "")

@@ -112,11 +112,11 @@ Friend Module AppUtils
     Friend ReadOnly BXGeneralSettings As New GeneralSettings()
 
     ''' <summary>
-    ''' The amount in words (StaffRoster.AmountToWords) followed by the currency. The wording
+    ''' The amount in words (AmountToTextConverter.Invoke) followed by the currency. The wording
     ''' choice in the last argument does not change this plain spelling.
     ''' </summary>
     Friend Function NumToStringArabic(ByVal amount As String, ByVal currency As String, ByVal wording As BooleanEnum) As String
-        Return Support.StaffRoster.AmountToWords(Val(amount)) & " " & currency
+        Return Support.AmountToTextConverter.Invoke(Val(amount)) & " " & currency
     End Function
 
     ''' <summary>

@@ -55,9 +55,9 @@ Friend NotInheritable Class CommonUI
     End Function
 
     ''' <summary>
-    ''' The amount spelled out in words (StaffRoster.AmountToWords) in the program's character set.
+    ''' The amount spelled out in words (AmountToTextConverter.Invoke) in the program's character set.
     ''' </summary>
     Friend Shared Function AmountInWords(ByVal amount As Object) As String
-        Return Support.StringDateHelpers.ConvertCharacterSet(Support.StaffRoster.AmountToWords(CDbl(amount)))
+        Return Support.StringDateHelpers.ConvertCharacterSet(Support.AmountToTextConverter.Invoke(CDbl(amount)))
     End Function
 End Class

@@ -177,9 +177,9 @@ Namespace Global.Support
                         val = ResourceReader.ReadInt32(144988) <> 0
                     Else
                         Dim segundo As Integer
-                        ' As above, ReportExporter.Execute(gestion) is evaluated only when the mes
+                        ' As above, TextLengthReader.Invoke(gestion) is evaluated only when the mes
                         ' check matches.
-                        If IntegerPartReader.Invoke(mes) <> ResourceReader.ReadInt32(144992) OrElse ReportExporter.Execute(gestion) <= ResourceReader.ReadInt32(144996) Then
+                        If IntegerPartReader.Invoke(mes) <> ResourceReader.ReadInt32(144992) OrElse TextLengthReader.Invoke(gestion) <= ResourceReader.ReadInt32(144996) Then
                             segundo = ResourceReader.ReadInt32(145000)
                         Else
                             segundo = ResourceReader.ReadInt32(145004)
@@ -243,9 +243,9 @@ Namespace Global.Support
                 Dim v As Integer = ComObjectReleaser.Invoke(BoxedValueCopier.Invoke(texto))
                 texto = NothingHolder.Payload
             Catch exception As Exception
-                NavigationBar.Invoke(exception)
+                ProjectErrorSetter.Invoke(exception)
                 texto = NothingHolder.Payload
-                FilterPanel.Invoke()
+                ErrorClearer.Invoke()
             Finally
                 GarbageCollectionRunner.Invoke()
             End Try
@@ -304,17 +304,17 @@ Namespace Global.Support
             ' text that passes this test is split into integer and decimal parts.
             condicion = If(TextPositionFinder.Invoke(Numero_original, StringTable2.GetString(3425), CType(ResourceReader.ReadInt32(145168), CompareMethod)) = ResourceReader.ReadInt32(145172), 1, 0) = ResourceReader.ReadInt32(145176)
             If condicion Then
-                partes = UnitsOfMeasure.Invoke(Numero_original, StringTable2.GetString(3425), ResourceReader.ReadInt32(145180), CType(ResourceReader.ReadInt32(145184), CompareMethod))
+                partes = TextSplitter.Invoke(Numero_original, StringTable2.GetString(3425), ResourceReader.ReadInt32(145180), CType(ResourceReader.ReadInt32(145184), CompareMethod))
                 argumentos = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(145188))
                 argumentos(ResourceReader.ReadInt32(145192)) = ResourceReader.ReadInt32(145196)
-                entero = StaffRoster.Invoke(ObjectToDoubleConverter.Invoke(LateIndexReader.Invoke(partes, argumentos, NameList.Names)))
+                entero = AmountToTextConverter.Invoke(ObjectToDoubleConverter.Invoke(LateIndexReader.Invoke(partes, argumentos, NameList.Names)))
                 argumentos = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(145200))
                 argumentos(ResourceReader.ReadInt32(145204)) = ResourceReader.ReadInt32(145208)
                 decimales = SharedHolder062.Invoke(LateIndexReader.Invoke(partes, argumentos, NameList.Names))
             Else
                 ' Without the split, the whole value becomes the integer part and decimales comes
                 ' from a fixed number.
-                entero = StaffRoster.Invoke(DoubleConverter.Invoke(Numero_original))
+                entero = AmountToTextConverter.Invoke(DoubleConverter.Invoke(Numero_original))
                 decimales = SelfHolder007.Invoke(ResourceReader.ReadInt32(145212))
             End If
             condicion = If(EmptyStringCheck.Invoke(entero) < ResourceReader.ReadInt32(145216), 1, 0) = ResourceReader.ReadInt32(145220)
@@ -428,8 +428,8 @@ Namespace Global.Support
         Sub ClearInputLanguages()
             ' Every matching language is passed to LanguageSwitcher, because the loop does not
             ' stop at the first match.
-            For Each lang As InputLanguage In SignatureCheck.Invoke()
-                If TextContainsChecker.Execute(CultureNameReader.Execute(DragDropHandler.Execute(lang)), StringTable2.GetString(284085)) Then
+            For Each lang As InputLanguage In InstalledInputLanguagesReader.Invoke()
+                If TextContainsChecker.Execute(CultureNameReader.Execute(InputLanguageCultureReader.Execute(lang)), StringTable2.GetString(284085)) Then
                     LanguageSwitcher.Invoke(lang)
                 End If
             Next
@@ -438,8 +438,8 @@ Namespace Global.Support
         Sub ResetInputLanguages()
             ' This is identical to ClearInputLanguages except for the string entry the language is
             ' matched against.
-            For Each lang As InputLanguage In SignatureCheck.Invoke()
-                If TextContainsChecker.Execute(CultureNameReader.Execute(DragDropHandler.Execute(lang)), StringTable2.GetString(284090)) Then
+            For Each lang As InputLanguage In InstalledInputLanguagesReader.Invoke()
+                If TextContainsChecker.Execute(CultureNameReader.Execute(InputLanguageCultureReader.Execute(lang)), StringTable2.GetString(284090)) Then
                     LanguageSwitcher.Invoke(lang)
                 End If
             Next
@@ -479,9 +479,9 @@ Namespace Global.Support
                     Using fs As FileStream = FileStreamOpener.Invoke(path, CType(ResourceReader.ReadInt32(145472), FileMode), CType(ResourceReader.ReadInt32(145476), FileAccess), CType(ResourceReader.ReadInt32(145480), FileShare))
                     End Using
                 Catch exception As Exception
-                    NavigationBar.Invoke(exception)
+                    ProjectErrorSetter.Invoke(exception)
                     sw = ResourceReader.ReadInt32(145488) <> 0
-                    FilterPanel.Invoke()
+                    ErrorClearer.Invoke()
                 End Try
             End If
             Return sw
@@ -493,9 +493,9 @@ Namespace Global.Support
                 Using img As Image = SelfHolder013.Invoke(filepath)
                 End Using
             Catch ex As OutOfMemoryException
-                NavigationBar.Invoke(ex)
+                ProjectErrorSetter.Invoke(ex)
                 retval = ResourceReader.ReadInt32(145492) <> 0
-                FilterPanel.Invoke()
+                ErrorClearer.Invoke()
                 Return retval
             End Try
             retval = ResourceReader.ReadInt32(145496) <> 0
