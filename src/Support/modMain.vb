@@ -71,7 +71,7 @@ Module modMain
     ''' <summary>
     ''' Fills the combo box with the list of the given kind, through the combo box helper.
     ''' Product: the product categories, the list that the product window saves its category to
-    ''' (frmProduct.10.vb) and fills its edit box from (frmProduct.8.vb), and that the master list
+    ''' (frmProduct.SaveRecord.vb) and fills its edit box from (frmProduct.LoadSelectedRecord.vb), and that the master list
     ''' window shows with the same key and name columns; its table and column names are hidden
     ''' strings, so it fills as far as they let it. vansalers: no file names a van salesmen's list
     ''' (no query, no master list and no read of the product window's cmbvansales), so that box
