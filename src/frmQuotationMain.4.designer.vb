@@ -1,4 +1,0 @@
-Partial Class frmQuotationMain
-    Inherits System.Windows.Forms.Form
-
-End Class
