@@ -1,4 +1,0 @@
-Partial Public Class arReceiptA403
-    Inherits DataDynamics.ActiveReports.ActiveReport
-
-End Class
