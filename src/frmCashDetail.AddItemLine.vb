@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmCashDetail
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Function SaveCashDetail(Optional ByVal code As String = "") As Boolean
+    Private Function AddItemLine(Optional ByVal code As String = "") As Boolean
 
         Dim cmd As OleDbCommand
         Dim newRowIndex As Long
@@ -103,10 +103,10 @@ Partial Public Class frmCashDetail
                 dgvDetail.Rows(CInt(newRowIndex)).Cells(ResourceReader.ReadInt32(10860)).Value = DatabaseModule.Reader(StringTable2.GetString(18529))
                 lblTotal.Text = Format(CDbl(DatabaseModule.Reader(StringTable2.GetString(9027))), StringTable2.GetString(9403))
 
-                ' Printing and recalculation are exclusive; only one of them runs for a new
+                ' The two total calculations are exclusive; only one of them runs for a new
                 ' line.
                 If RecordStore.Defaults.PrintLevel > ResourceReader.ReadInt32(10864) Then
-                    PrintCashDetail2()
+                    CalculateModeTotals()
                 Else
                     CalculateCashDetail()
                 End If

@@ -127,6 +127,6 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub SaveCashDetailClick(ByVal sender As Object, ByVal e As EventArgs) Handles ConfirmButton.Click
-        BuildCashDetailReport()
+        SaveCashDetailRecord()
     End Sub
 End Class

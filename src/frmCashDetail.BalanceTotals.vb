@@ -8,7 +8,7 @@ Partial Public Class frmCashDetail : Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Function"
 
-    Private Sub PrintCashDetail()
+    Private Sub CalculateBalanceTotals()
 
         Dim iRowCount As Integer = ResourceReader.ReadInt32(11048)
         Dim intCurrentTotalAmount_Balance, intDiscount_Total, dblTotalAmount_Credit As Double

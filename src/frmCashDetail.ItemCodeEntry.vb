@@ -12,7 +12,7 @@ Partial Public Class frmCashDetail
         Dim dlgrslt As DialogResult = objFrmProduct.ShowDialog
         AppFlags.FromItemText = ResourceReader.ReadInt32(11368) <> 0
         If Len(DatabaseModule.UserName) > ResourceReader.ReadInt32(11372) Or (Trim(DatabaseModule.UserName) = "") = (ResourceReader.ReadInt32(11384) <> 0) Then
-            SaveCashDetail(DatabaseModule.UserName)
+            AddItemLine(DatabaseModule.UserName)
         End If
         AppFlags.FromItemText = ResourceReader.ReadInt32(11388) <> 0
         DatabaseModule.UserName = ""
@@ -43,9 +43,9 @@ Partial Public Class frmCashDetail
                 ' Strings.Replace returns only the text from its Start position onward, so the
                 ' start value read here can also drop leading characters.
                 txtItemCode.Text = Replace(Trim(txtItemCode.Text), StringTable2.GetString(232), "", ResourceReader.ReadInt32(11412), ResourceReader.ReadInt32(11416), CType(ResourceReader.ReadInt32(11420), CompareMethod)).Replace(StringTable2.GetString(10647), "").Replace(StringTable2.GetString(10650), "")
-                ' If the cleaned code cannot be saved directly, the product lookup opens so the
+                ' If the cleaned code cannot be added as a line, the product lookup opens so the
                 ' item can be picked instead.
-                If SaveCashDetail(txtItemCode.Text) Then
+                If AddItemLine(txtItemCode.Text) Then
                     txtItemCode.Text = ""
                 Else
                     DatabaseModule.UserName = ""
@@ -53,7 +53,7 @@ Partial Public Class frmCashDetail
                     AppFlags.ProductLookup = ResourceReader.ReadInt32(11428) <> 0
                     Dim dlgrslt As DialogResult = frmProduct.ShowDialog
                     If Len(DatabaseModule.UserName) > ResourceReader.ReadInt32(11432) Or (Trim(DatabaseModule.UserName) = "") = (ResourceReader.ReadInt32(11444) <> 0) Then
-                        SaveCashDetail(DatabaseModule.UserName)
+                        AddItemLine(DatabaseModule.UserName)
                     End If
                     AppFlags.FromItemText = ResourceReader.ReadInt32(11448) <> 0
                     DatabaseModule.UserName = ""
@@ -72,7 +72,7 @@ Partial Public Class frmCashDetail
                 ' This decides whether the key character still reaches the text box.
                 e.Handled = ResourceReader.ReadInt32(11472) <> 0
                 txtItemCode.Text = Replace(Trim(txtItemCode.Text), StringTable2.GetString(232), "", ResourceReader.ReadInt32(11476), ResourceReader.ReadInt32(11480), CType(ResourceReader.ReadInt32(11484), CompareMethod)).Replace(StringTable2.GetString(10647), "").Replace(StringTable2.GetString(10650), "")
-                If SaveCashDetail(txtItemCode.Text) Then
+                If AddItemLine(txtItemCode.Text) Then
                     txtItemCode.Text = ""
                 Else
                     DatabaseModule.UserName = ""
@@ -80,7 +80,7 @@ Partial Public Class frmCashDetail
                     AppFlags.ProductLookup = ResourceReader.ReadInt32(11492) <> 0
                     Dim dlgrslt As DialogResult = frmProduct.ShowDialog
                     If Len(DatabaseModule.UserName) > ResourceReader.ReadInt32(11496) Or (Trim(DatabaseModule.UserName) = "") = (ResourceReader.ReadInt32(11508) <> 0) Then
-                        SaveCashDetail(DatabaseModule.UserName)
+                        AddItemLine(DatabaseModule.UserName)
                     End If
                     AppFlags.FromItemText = ResourceReader.ReadInt32(11512) <> 0
                     DatabaseModule.UserName = ""

@@ -5,7 +5,7 @@ Partial Public Class frmCashDetail
     ''' Sums the sale lines in grdDetail, writes a value back into each line, and then fills the
     ''' total, rate, adjustment and net boxes according to CalculationMode.
     ''' </summary>
-    Private Sub PrintCashDetail2()
+    Private Sub CalculateModeTotals()
         Dim rowIndex As Integer = Support.ConstantTable.ReadInt32(10872)
         Dim totalTax As Double, totalDeduction As Double
         Dim totalBase As Double = Support.ConstantTable.ReadDouble(10876)

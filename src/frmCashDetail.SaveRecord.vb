@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmCashDetail
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub BuildCashDetailReport()
+    Private Sub SaveCashDetailRecord()
         Dim detailId As Long
         Dim codeText As String
         Dim sequenceNo As Integer
