@@ -46,13 +46,13 @@ Partial Public Class frmCashMain
         End If
     End Sub
 
-    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSort.Click
+    Private Sub OnReloadClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSort.Click
         GridBinder.Invoke(grdLoadBook, BuildCashTable())
         ConfigureGridColumns()
         FormUpdater.Invoke(Me)
     End Sub
 
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles itemDelete.Click
+    Private Sub OnDeleteClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles itemDelete.Click
         Dim sCloseDate As String
         Dim nSqlId As Long
         Dim cd As Byte
@@ -136,7 +136,7 @@ Partial Public Class frmCashMain
         End If
     End Sub
 
-    Private Sub OnResetClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowGroupingSort.Click
+    Private Sub OnFilterByDateClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowGroupingSort.Click
         ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmCalendar
         Dim rst As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
 

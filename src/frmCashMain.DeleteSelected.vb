@@ -17,7 +17,7 @@ Partial Public Class frmCashMain
     ''' one. It may stop before any work (grid check, quiet mode or a declined confirmation for a
     ''' large selection).
     ''' </summary>
-    Private Sub ProcessCashPayment(sender As Object, e As EventArgs) Handles itemDeleteSelect.Click
+    Private Sub DeleteSelectedSales(sender As Object, e As EventArgs) Handles itemDeleteSelect.Click
         Dim recordId As Long
         Dim SM As Long
         Dim rowHandle As Integer
@@ -96,7 +96,7 @@ Partial Public Class frmCashMain
         End If
     End Sub
 
-    Private Sub RefreshPaymentStatus(sender As Object, e As EventArgs) Handles PaidCheckBox.CheckedChanged
+    Private Sub FocusPaidCheckBox(sender As Object, e As EventArgs) Handles PaidCheckBox.CheckedChanged
         Dim Sm As Boolean = Holder043.Invoke(PaidCheckBox)
     End Sub
 End Class

@@ -36,7 +36,7 @@ Partial Public Class frmCashMain
             Else
                 matched = CInt(keyCode) = ResourceReader.ReadInt32(14540)
                 If matched Then
-                    OnSaveClick(BoxedValueCopier.Invoke(sender), e)
+                    OnDeleteClick(BoxedValueCopier.Invoke(sender), e)
                 Else
                     matched = CInt(keyCode) = ResourceReader.ReadInt32(14544)
                     If matched Then
