@@ -151,7 +151,7 @@ Partial Public Class frmCustomer
         Else
             Holder043.Invoke(grdCustomer)
             ' The handler runs before the controls switch to the editing state.
-            HandleCustomerSave(ObjectValueGetter.Execute(sender), e)
+            LoadSelectedCustomer(ObjectValueGetter.Execute(sender), e)
             SetControlsEnabled(ConstantTable.GetValue(39076) <> 0)
             Holder029.Invoke(btnDELETE, ConstantTable.GetValue(39080) <> 0)
             ControlVisibilitySetter.Invoke(btnDELETE, ConstantTable.GetValue(39084) <> 0)

@@ -29,8 +29,8 @@ Partial Public Class frmCustomer
 
     Private Sub grvCustomerList_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GridView1.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' The save runs first, and only then are the key arguments changed.
-            HandleCustomerSave(sender, e)
+            ' The selected record loads first, and only then are the key arguments changed.
+            LoadSelectedCustomer(sender, e)
             ChangeKeyEventArguments(e, True)
         End If
     End Sub

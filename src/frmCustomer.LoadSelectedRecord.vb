@@ -6,7 +6,7 @@ Partial Public Class frmCustomer
     ''' <summary>
     ''' Loads the selected grid row's record into the edit fields.
     ''' </summary>
-    Private Sub HandleCustomerSave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LoadSelectedCustomer(ByVal sender As Object, ByVal e As EventArgs)
 
         Dim lSelectedId As Long
         Dim iRowHandle As Integer
