@@ -52,7 +52,7 @@ Partial Public Class frmInvBillDetail
     ''' </summary>
     Private Sub HandleStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckFodecComput.CheckedChanged
         If BoolConverter.Invoke(ckFodecComput) Then
-            RefreshBillTotals()
+            BuildDocumentNumber()
             EnabledFlagSetter.Invoke(txtFodec, Support.ConstantTable.ReadInt32(49232) <> 0)
         Else
             SlotHolder075.Invoke(txtFodec, "")
@@ -65,7 +65,7 @@ Partial Public Class frmInvBillDetail
     ''' Builds the next document number into txtFodec from the numbering row, the current date and
     ''' the last stored counter.
     ''' </summary>
-    Private Sub RefreshBillTotals()
+    Private Sub BuildDocumentNumber()
         ' DatabaseModule.SqlText is shared state. Every later query in this method replaces it, so
         ' each query must be run before the next assignment.
         DatabaseModule.SqlText = DayHolder.Run(StringTable2.GetString(18980), SelfHolder007.Run(RecordStore.Defaults.Key))

@@ -90,7 +90,7 @@ Partial Public Class frmInvBillDetail
                     ' An existing name is accepted only when party updating is enabled and ticked.
                     ' Otherwise the rebuild is abandoned.
                     If chkUpdateParty.Enabled AndAlso chkUpdateParty.Checked Then
-                        Call RefreshBillTotals()
+                        Call BuildDocumentNumber()
                     Else
                         MessageBox.Show("" & Trim(txtCustomerName1.Text) & "", "Billing", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         txtCustomerName1.Focus()
