@@ -7,7 +7,7 @@ Imports Support
 Partial Public Class frmReceivedMain
     Inherits Form
 
-    Private Sub SaveReceivedRecord(sender As Object, e As EventArgs) Handles DeleteItem.Click
+    Private Sub DeleteReceivedRecord(sender As Object, e As EventArgs) Handles DeleteItem.Click
         Dim VNo As String, RecID As Long, rst As Byte, StrSQL As String
         Dim cmd As OleDbCommand, SqlParts() As String
         ' Leaves at once when the grid's row count equals the stored value, before any row is
@@ -80,7 +80,7 @@ Partial Public Class frmReceivedMain
         End Try
     End Sub
 
-    Private Sub ConfirmClose(sender As Object, e As EventArgs) Handles FilterDateBtn.Click
+    Private Sub FilterByDateRange(sender As Object, e As EventArgs) Handles FilterDateBtn.Click
         ModalDialogShower.Invoke(ReportContext.ActiveDocument.SummaryForm)
         ' The flag becomes 1 or 0 so it can be compared with the stored integer.
         If If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(123620) Then Exit Sub
