@@ -12,7 +12,7 @@ Partial Public Class frmQuotationMain
     ''' Deletes the focused quotation after confirmation: runs two SQL statements keyed on its
     ''' number, removes the grid row and refreshes the count label.
     ''' </summary>
-    Private Sub GenerateQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem6.Click
+    Private Sub DeleteQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem6.Click
         Dim quotationNo As Long
         Dim quotationText As String
         Dim answer As Byte
