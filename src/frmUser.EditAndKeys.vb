@@ -9,12 +9,12 @@ Partial Public Class frmUser
             Exit Sub
         End If
 
-        ' The mode is read before HandleFormLoad runs, so the states below follow the radio button
+        ' The mode is read before LoadSelectedUser runs, so the states below follow the radio button
         ' as it stood when the event fired.
         Dim b As Boolean
         b = rbView.Checked
 
-        HandleFormLoad(sender, e)
+        LoadSelectedUser(sender, e)
         pnDtl.Enabled = Not b
         tsBtnSave.Enabled = Not b
         ' Delete and New stay enabled in both modes.
@@ -38,7 +38,7 @@ Partial Public Class frmUser
     Private Sub HandleKeyDown2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdPrivilege.KeyDown
         ' Key code 13 is Enter; it reloads and forces view mode.
         If CInt(e.KeyCode) = 13 Then
-            HandleFormLoad(sender, e)
+            LoadSelectedUser(sender, e)
             rbView.Checked = True
         End If
     End Sub

@@ -26,7 +26,7 @@ Partial Public Class frmUser
             ' Each shortcut key is a stored integer cast to Keys, so the bindings live in the
             ' resource data. If two stored values are equal, only the earlier case runs.
             Case CType(ResourceReader.ReadInt32(143360), Keys)
-                OnCheckedChanged(sender, e)
+                OnNewClick(sender, e)
             Case CType(ResourceReader.ReadInt32(143364), Keys)
                 OnUserEdited(sender, e)
             ' A key matching this value does nothing, and no later case can match it.
@@ -35,7 +35,7 @@ Partial Public Class frmUser
                 ' When the stored flag is nonzero, the key press never reaches the focused
                 ' control.
                 e.SuppressKeyPress = ResourceReader.ReadInt32(143376) <> 0
-                OnActiveChanged(sender, e)
+                OnAbortClick(sender, e)
             Case CType(ResourceReader.ReadInt32(143380), Keys)
                 SaveUserClick(sender, e)
             Case CType(ResourceReader.ReadInt32(143384), Keys)
@@ -53,7 +53,7 @@ Partial Public Class frmUser
         dgCurrent.Text = ""
         SetControlsEnabled(False)
         ConfigureGrid()
-        SaveUser(ResourceReader.ReadInt32(143424) <> 0)
+        LoadUserList(ResourceReader.ReadInt32(143424) <> 0)
     End Sub
 
     Private Sub HandleFormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

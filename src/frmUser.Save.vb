@@ -53,7 +53,7 @@ Partial Public Class frmUser
             PendingEventsProcessor.Execute()
         End If
         PageLayout.Invoke(Holder41.Invoke(grdUsers))
-        SaveUser(ResourceReader.ReadInt32(143980) <> 0)
+        LoadUserList(ResourceReader.ReadInt32(143980) <> 0)
         SetControlsEnabled(ResourceReader.ReadInt32(143984) <> 0)
         Holder029.Invoke(chkActive, ResourceReader.ReadInt32(143988) <> 0)
         ControlVisibilitySetter.Invoke(chkActive, ResourceReader.ReadInt32(143992) <> 0)
@@ -67,9 +67,9 @@ Partial Public Class frmUser
         End If
     End Function
 
-    Private Sub OnSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         PageLayout.Invoke(Holder41.Invoke(grdUsers))
-        SaveUser(ResourceReader.ReadInt32(144004) <> 0)
+        LoadUserList(ResourceReader.ReadInt32(144004) <> 0)
     End Sub
 
     Private Sub OnKeyPressValidate(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
@@ -80,15 +80,15 @@ Partial Public Class frmUser
         ElseIf InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(144056) Then
             LoginValidator.Invoke(e, ResourceReader.ReadInt32(144060) <> 0)
             PageLayout.Invoke(Holder41.Invoke(grdUsers))
-            SaveUser(ResourceReader.ReadInt32(144064) <> 0)
+            LoadUserList(ResourceReader.ReadInt32(144064) <> 0)
         End If
     End Sub
 
-    Private Sub OnFormShown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         FormCloser.Invoke(Me)
     End Sub
 
-    Private Sub OnCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+    Private Sub OnNewClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         _isEditing = ResourceReader.ReadInt32(144068) <> 0
         SetControlsEnabled(ResourceReader.ReadInt32(144072) <> 0)
         Dim focused As Boolean = Holder043.Invoke(txtUserName)
@@ -118,7 +118,7 @@ Partial Public Class frmUser
         End If
     End Sub
 
-    Private Sub OnActiveChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemAbort.Click
+    Private Sub OnAbortClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemAbort.Click
         SetControlsEnabled(ResourceReader.ReadInt32(144132) <> 0)
     End Sub
 End Class

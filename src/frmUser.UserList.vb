@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmUser
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub SaveUser(Optional ByVal filter As Boolean = False)
+    Private Sub LoadUserList(Optional ByVal filter As Boolean = False)
         DatabaseModule.SqlText = StringTable2.GetString(278408)
         Dim reader As OleDbDataReader = Nothing
         Dim rowIndex As Long
@@ -52,7 +52,7 @@ Partial Public Class frmUser
         End If
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles grdPrivilege.SelectionChanged
+    Private Sub LoadSelectedUser(ByVal sender As Object, ByVal e As EventArgs) Handles grdPrivilege.SelectionChanged
         Dim userTable As DataTable
         If chkXNew.Checked Then
             txtXUserName.Focus()
