@@ -61,7 +61,7 @@ Partial Public Class frmStockMain
 
 #End Region
 
-    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bni_Delete.Click
+    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bni_Delete.Click
 
         Dim itemName As String
         Dim itemId As Long
@@ -125,7 +125,7 @@ Partial Public Class frmStockMain
 
     End Sub
 
-    Private Sub OnCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bni_NewStockControllerTransaction.Click
+    Private Sub OnFilterByDateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bni_NewStockControllerTransaction.Click
 
         ModalDialogShower.Invoke(ReportContext.ActiveDocument.ClosingMessage)
 

@@ -37,7 +37,7 @@ Partial Public Class frmStockMain
 
         ElseIf modeEcran = (Keys.Control Or Keys.N) Then
 
-            Call OnSaveClick(CType(sender, frmStockMain), e)
+            Call OnDeleteClick(CType(sender, frmStockMain), e)
 
         ElseIf modeEcran = (Keys.Control Or Keys.M) Then
             Call btnEDIT_Click(CType(sender, frmStockMain), e)
