@@ -7,21 +7,21 @@ Partial Public Class frmSupplier
     ''' <summary>
     ''' btnNext's action (PageDown): the next supplier in the list.
     ''' </summary>
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnNext.Click
+    Private Sub MoveToNextSupplier(ByVal sender As Object, ByVal e As EventArgs) Handles btnNext.Click
         GridView1.MoveNext()
     End Sub
 
     ''' <summary>
     ''' btnPrevious's action (PageUp): the previous supplier in the list.
     ''' </summary>
-    Private Sub OnEditClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrevious.Click
+    Private Sub MoveToPreviousSupplier(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrevious.Click
         GridView1.MovePrev()
     End Sub
 
     ''' <summary>
     ''' btnFirst's action (Home): the first supplier in the list.
     ''' </summary>
-    Private Sub SaveSupplier(ByVal sender As Object, ByVal e As EventArgs) Handles btnFirst.Click
+    Private Sub MoveToFirstSupplier(ByVal sender As Object, ByVal e As EventArgs) Handles btnFirst.Click
         GridView1.MoveFirst()
     End Sub
 

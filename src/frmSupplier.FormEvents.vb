@@ -21,11 +21,11 @@ Partial Public Class frmSupplier
     Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.PageDown
-                If Me.btnNext.Enabled = True Then Call Me.OnSaveClick(sender, e)
+                If Me.btnNext.Enabled = True Then Call Me.MoveToNextSupplier(sender, e)
             Case Keys.PageUp
-                If Me.btnPrevious.Enabled = True Then Me.OnEditClick(sender, e)
+                If Me.btnPrevious.Enabled = True Then Me.MoveToPreviousSupplier(sender, e)
             Case Keys.Home
-                If Me.btnFirst.Enabled = True Then Me.SaveSupplier(sender, e)
+                If Me.btnFirst.Enabled = True Then Me.MoveToFirstSupplier(sender, e)
             Case Keys.F5
                 ' Marked handled so F5 is not passed on to the focused control before the screen
                 ' reloads.
