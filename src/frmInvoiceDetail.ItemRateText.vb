@@ -12,7 +12,7 @@ Partial Public Class frmInvoiceDetail
     ''' Reads one item row, derives rate, abatement, reason, VAT rate and the delivery-note flag,
     ''' then fills txtAmount through one of three branches.
     ''' </summary>
-    Private Sub LoadInvoiceDetail()
+    Private Sub BuildItemRateText()
 
         DatabaseModule.SqlText = DayHolder.Invoke(StringTable2.GetString(18980), SelfHolder007.Invoke(RecordStore.Product.Code))
 

@@ -64,7 +64,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub UpdateSelectionState(ByVal sender As Object, ByVal e As EventArgs) Handles chkSelection.CheckedChanged
         If BoolConverter.Invoke(chkSelection) Then
-            LoadInvoiceDetail()
+            BuildItemRateText()
             EnabledFlagSetter.Invoke(txtSelection, ResourceReader.ReadInt32(68828) <> 0)
         Else
             ' Unchecking clears the text before the field state changes, so no old value stays
