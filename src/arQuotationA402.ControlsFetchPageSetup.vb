@@ -49,7 +49,7 @@ Partial Public Class arQuotationA402
 
 #Region "Events"
     ''' <summary>
-    ''' Runs once per data row. It advances the row counter and decides the row's visibility from
+    ''' Runs once per data row. It advances the row counter and decides the fetch's EOF flag from
     ''' the configured line limit.
     ''' </summary>
     Private Sub OnFetchData(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
@@ -61,9 +61,9 @@ Partial Public Class arQuotationA402
         If _quotationNo > RowCountReader.GetLimit(ReportContext.ActiveDocument.Params.intPrintingA4_32LinesVersion) Then
             ' The table value becomes a Boolean by comparison with zero, so any nonzero entry
             ' counts as True.
-            FetchHelper.SetVisible(e, ConstantTable.GetValue(174816) <> 0)
+            FetchHelper.SetEof(e, ConstantTable.GetValue(174816) <> 0)
         Else
-            FetchHelper.SetVisible(e, ConstantTable.GetValue(174820) <> 0)
+            FetchHelper.SetEof(e, ConstantTable.GetValue(174820) <> 0)
         End If
     End Sub
 

@@ -72,7 +72,7 @@ Partial Public Class arReceiptA401
         ' still takes the second branch. With _recordCount at zero, any positive step takes the
         ' first branch on the very first fetch.
         If _rowCount > _recordCount Then
-            ' Only the result of comparing the read value with zero reaches SetVisible, so every
+            ' Only the result of comparing the read value with zero reaches FetchEofSetter, so every
             ' non-zero value acts the same.
             Support.FetchEofSetter.Invoke(e, Support.ResourceReader.ReadInt32(185508) <> 0)
 

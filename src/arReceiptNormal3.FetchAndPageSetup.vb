@@ -11,12 +11,12 @@ Partial Public Class arReceiptNormal3
 
 	Private Sub OnDetailFetch(ByVal a As Object, ByVal b As DataDynamics.ActiveReports.ActiveReport.FetchEventArgs) Handles Me.FetchData
 		_detailCount = _detailCount + Support.ConstantTable.ReadInt32(233580)
-		' Checked on every fetch, so each row's visibility follows from how many rows came before
+		' Checked on every fetch, so each fetch's EOF flag follows from how many rows came before
 		' it compared with the MaxRows limit.
 		If _detailCount > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Settings.MaxRows) Then
-			Support.FetchHelper.SetVisible(b, Support.ConstantTable.ReadInt32(233584) <> 0)
+			Support.FetchHelper.SetEof(b, Support.ConstantTable.ReadInt32(233584) <> 0)
 		Else
-			Support.FetchHelper.SetVisible(b, Support.ConstantTable.ReadInt32(233588) <> 0)
+			Support.FetchHelper.SetEof(b, Support.ConstantTable.ReadInt32(233588) <> 0)
 		End If
 	End Sub
 

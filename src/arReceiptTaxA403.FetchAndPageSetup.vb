@@ -10,12 +10,12 @@ Partial Public Class arReceiptTaxA403
         ' Each fetched row adds a stored step to the index, so _pageLimit is compared against
         ' this running count.
         _pageIndex = _pageIndex + Support.ConstantTable.ReadInt32(252000)
-        ' Rows counted past _pageLimit take one stored visibility flag and the rest take the
+        ' Rows counted past _pageLimit take one stored EOF flag and the rest take the
         ' other; a nonzero value means true.
         If _pageIndex > _pageLimit Then
-            Support.FetchHelper.SetVisible(e, Support.ConstantTable.ReadInt32(252004) <> 0)
+            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(252004) <> 0)
         Else
-            Support.FetchHelper.SetVisible(e, Support.ConstantTable.ReadInt32(252008) <> 0)
+            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(252008) <> 0)
         End If
     End Sub
 

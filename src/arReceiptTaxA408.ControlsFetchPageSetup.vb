@@ -47,12 +47,12 @@ Partial Public Class arReceiptTaxA408
         ' incremented value against _recordCount, and every fetch counts, visible or not.
         _pageNumber = _pageNumber + Support.ConstantTable.GetValue(270088)
 
-        ' Fetches past _recordCount take one visibility flag and the rest take the other; the flag
+        ' Fetches past _recordCount take one EOF flag and the rest take the other; the flag
         ' is whether the table value is non-zero.
         If _pageNumber > _recordCount Then
-            Support.FetchHelper.SetVisible(eArgs, Support.ConstantTable.GetValue(270092) <> 0)
+            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.GetValue(270092) <> 0)
         Else
-            Support.FetchHelper.SetVisible(eArgs, Support.ConstantTable.GetValue(270096) <> 0)
+            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.GetValue(270096) <> 0)
         End If
     End Sub
 

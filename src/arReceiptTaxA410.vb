@@ -64,11 +64,11 @@ Partial Public Class arReceiptTaxA410
         ' The comparison is strict: a count equal to _recordCount still takes the second branch,
         ' and only a count past it takes the first.
         If _lineCount > _recordCount Then
-            ' Each visibility flag is a table value tested against zero, so any nonzero entry
+            ' Each EOF flag is a table value tested against zero, so any nonzero entry
             ' gives True and only zero gives False.
-            Support.FetchHelper.SetVisible(eArgs, Support.ConstantTable.ReadInt32(277152) <> 0)
+            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.ReadInt32(277152) <> 0)
         Else
-            Support.FetchHelper.SetVisible(eArgs, Support.ConstantTable.ReadInt32(277156) <> 0)
+            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.ReadInt32(277156) <> 0)
         End If
 
     End Sub
