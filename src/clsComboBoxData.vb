@@ -36,7 +36,7 @@ Public Class clsComboBoxData
                 .MaxDropDownItems = 20
             End With
         Catch e As Exception
-            Dim result As DialogResult = MessageBox.Show(e.Message)
+            MessageBox.Show(e.Message)
         Finally
             If DatabaseModule.Reader IsNot Nothing AndAlso Not DatabaseModule.Reader.IsClosed Then
                 DatabaseModule.Reader.Close()
@@ -90,13 +90,13 @@ Public Class clsComboBoxData
                                 ' text.
                                 .Add("", OleDb.OleDbType.Integer).Value = intPK
                             End With
-                            Dim rowsAffected As Integer = .ExecuteNonQuery()
+                            .ExecuteNonQuery()
                             .Parameters.Clear()
                         End With
                     End Using
                 Catch e As Exception
                     ' An insert error is shown and 0 is returned, as no entry was added.
-                    Dim result As DialogResult = MessageBox.Show(e.Message)
+                    MessageBox.Show(e.Message)
                     intPK = 0
                 End Try
             Else
@@ -128,7 +128,7 @@ Public Class clsComboBoxData
         End If
         DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(sql, DatabaseModule.Connection)
         DatabaseModule.DataSet = New DataSet
-        Dim rowCount As Integer = DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
+        DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
         Dim myDatatable As DataTable = DatabaseModule.DataSet.Tables(0)
         ' Only the first row is used, and an empty result throws here because nothing catches it.
         cmbCtrl.Text = "" & myDatatable.Rows(0)(strFieldName).ToString()

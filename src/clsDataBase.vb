@@ -22,7 +22,7 @@ Public Class clsDataBase
             DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(Sql, DatabaseModule.Connection)
             DatabaseModule.DataSet = New DataSet
             DatabaseModule.DataSet.Clear()
-            Dim i As Integer = DatabaseModule.Adapter.Fill(DatabaseModule.DataSet, strTable)
+            DatabaseModule.Adapter.Fill(DatabaseModule.DataSet, strTable)
             DGV.DataSource = DatabaseModule.DataSet.Tables(strTable)
             DatabaseModule.Adapter.Dispose()
             DatabaseModule.DataSet.Dispose()
@@ -31,7 +31,7 @@ Public Class clsDataBase
             ' returned.
             Return DatabaseModule.DataSet.Tables(0).Rows.Count
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
             Return 0
         End Try
     End Function
@@ -50,7 +50,7 @@ Public Class clsDataBase
             DatabaseModule.Connection.Close()
             Return dt.Rows.Count
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
             Return 0
         End Try
     End Function
@@ -66,11 +66,11 @@ Public Class clsDataBase
             DatabaseModule.Command.CommandText = Sql
             AddValues(DatabaseModule.Command, values)
             ' The affected-row count is not used; True means only that no exception was raised.
-            Dim i As Integer = DatabaseModule.Command.ExecuteNonQuery
+            DatabaseModule.Command.ExecuteNonQuery
             DatabaseModule.Command.Dispose()
             result = True
         Catch ex As Exception
-            Dim dlr As MsgBoxResult = MsgBox("Lỗi: " & ex.Message, MsgBoxStyle.DefaultButton1 + MsgBoxStyle.ApplicationModal + MsgBoxStyle.Critical, "Xác nhận")
+            MsgBox("Lỗi: " & ex.Message, MsgBoxStyle.DefaultButton1 + MsgBoxStyle.ApplicationModal + MsgBoxStyle.Critical, "Xác nhận")
         End Try
         Return result
     End Function
@@ -123,13 +123,13 @@ Public Class clsDataBase
             DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(Sql, DatabaseModule.Connection)
             DatabaseModule.DataSet = New DataSet
             ' Every row is loaded just to be counted.
-            Dim i As Integer = DatabaseModule.Adapter.Fill(DatabaseModule.DataSet, "TBL")
+            DatabaseModule.Adapter.Fill(DatabaseModule.DataSet, "TBL")
             DatabaseModule.Adapter.Dispose()
             DatabaseModule.DataSet.Dispose()
             DatabaseModule.Connection.Close()
             Return DatabaseModule.DataSet.Tables("TBL").Rows.Count
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
             Return 0
         End Try
     End Function
@@ -145,7 +145,7 @@ Public Class clsDataBase
                 Return CLng(DatabaseModule.Command.ExecuteScalar)
             End If
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
             Return 0
         End Try
     End Function
@@ -160,7 +160,7 @@ Public Class clsDataBase
                 Return CStr(DatabaseModule.Command.ExecuteScalar)
             End If
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
             Return ""
         End Try
     End Function
@@ -169,25 +169,25 @@ Public Class clsDataBase
             If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
             DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(Sql, DatabaseModule.Connection)
             DatabaseModule.DataSet = New DataSet
-            Dim i As Integer = DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
+            DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
             DatabaseModule.Adapter.Dispose()
             DatabaseModule.DataSet.Dispose()
             DatabaseModule.Connection.Close()
             ' A query returning no rows throws here; the catch shows the message and returns 0.
             Return CLng(DatabaseModule.DataSet.Tables(0).Rows(0).Item(0))
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
             Return 0
         End Try
     End Function
     Public Function SetupFormatNew(ByVal Sql As String, ByVal sPrefix As String, ByVal sMinus As String, ByVal sYear As String, ByVal sLength As String, ByVal sMonth As String) As DataTable
         Dim iCount As Long
         Dim dt As New DataTable
-        Dim Col1 As DataColumn = dt.Columns.Add("dtI_IDNumber", GetType(String))
-        Dim Col2 As DataColumn = dt.Columns.Add("dtC_Prefix", GetType(Boolean))
-        Dim Col3 As DataColumn = dt.Columns.Add("dtC_Minus", GetType(Boolean))
-        Dim Col4 As DataColumn = dt.Columns.Add("dtC_Year", GetType(Integer))
-        Dim Col5 As DataColumn = dt.Columns.Add("dtC_Length", GetType(Boolean))
+        dt.Columns.Add("dtI_IDNumber", GetType(String))
+        dt.Columns.Add("dtC_Prefix", GetType(Boolean))
+        dt.Columns.Add("dtC_Minus", GetType(Boolean))
+        dt.Columns.Add("dtC_Year", GetType(Integer))
+        dt.Columns.Add("dtC_Length", GetType(Boolean))
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
         DatabaseModule.Command.Connection = DatabaseModule.Connection
@@ -212,10 +212,10 @@ Public Class clsDataBase
     Public Function SetupFormat(ByVal Sql As String, ByVal sPrefix As String, ByVal sMinus As String, ByVal sYear As String, ByVal sLength As String) As DataTable
         Dim iCount As Long
         Dim dt As New DataTable
-        Dim Col1 As DataColumn = dt.Columns.Add("dtI_IDNumber", GetType(String))
-        Dim Col2 As DataColumn = dt.Columns.Add("dtC_Prefix", GetType(Boolean))
-        Dim Col3 As DataColumn = dt.Columns.Add("dtC_Minus", GetType(Boolean))
-        Dim Col4 As DataColumn = dt.Columns.Add("dtC_Year", GetType(Integer))
+        dt.Columns.Add("dtI_IDNumber", GetType(String))
+        dt.Columns.Add("dtC_Prefix", GetType(Boolean))
+        dt.Columns.Add("dtC_Minus", GetType(Boolean))
+        dt.Columns.Add("dtC_Year", GetType(Integer))
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(Sql, DatabaseModule.Connection)
         DatabaseModule.Command.Connection = DatabaseModule.Connection
@@ -271,11 +271,11 @@ Public Class clsDataBase
                     con.CommandText = "Insert Into " & strTable & " (" & strFieldName & ", " & strFieldPK & ") Values (?, ?)"
                     con.Parameters.Add("@Name", OleDb.OleDbType.VarChar).Value = str
                     con.Parameters.Add("@ID", OleDb.OleDbType.Integer).Value = NewID
-                    Dim i As Integer = con.ExecuteNonQuery
+                    con.ExecuteNonQuery
                     con.Parameters.Clear()
                 End Using
             Catch ex As Exception
-                Dim r As DialogResult = MessageBox.Show(ex.Message)
+                MessageBox.Show(ex.Message)
                 NewID = 0
             End Try
         Else

@@ -27,7 +27,7 @@ Public Class frmBackupDB
     ''' </summary>
     Private Sub btnBrowseSource_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseDestButton.Click
         Dim BrowseFF As New FolderBrowserDialog
-        Dim dr As DialogResult = BrowseFF.ShowDialog
+        BrowseFF.ShowDialog
         Dim sdest As String, dest As String, FNm As String
         Dim h As Date, i As Date, j As Date, k As Date, l As Date, m As Date
         ' A cancelled dialog leaves SelectedPath empty, which compares equal to Nothing here.

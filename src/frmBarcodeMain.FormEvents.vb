@@ -10,7 +10,7 @@ Partial Public Class frmBarcodeMain
     Friend WithEvents ElephantItem As DevComponents.DotNetBar.ButtonItem
 
     Private Sub ValidateInput(sender As Object, e As EventArgs)
-        Dim isDone As Boolean = Holder043.Invoke(SearchBox)
+        Holder043.Invoke(SearchBox)
     End Sub
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown

@@ -10,17 +10,17 @@ Partial Public Class frmBarcodeMain
         AppFlags.blnSearch = ResourceReader.ReadInt32(5356) <> 0
         AppFlags.blnSearchBarcode = ResourceReader.ReadInt32(5360) <> 0
         Dim oProduct As frmProduct = ProductFormFactory.Invoke()
-        Dim dResult As System.Windows.Forms.DialogResult = ModalDialogShower.Invoke(oProduct)
+        ModalDialogShower.Invoke(oProduct)
         ' Or is not short-circuiting, so both tests always run, even when the first one already
         ' decides.
         If EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(5364) Or (If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(5368) <> 0) = ResourceReader.ReadInt32(5372), 1, 0) = ResourceReader.ReadInt32(5376)) Then
-            Dim blnTemp As Boolean = LookupBarcode(DatabaseModule.UserName)
+            LookupBarcode(DatabaseModule.UserName)
         End If
         ' This runs whatever the dialog returned, so the search flags never stay set past this
         ' handler.
         AppFlags.blnSearch = ResourceReader.ReadInt32(5380) <> 0
         DatabaseModule.UserName = ""
-        Dim blnFocused As Boolean = Holder043.Run(txtItemCode)
+        Holder043.Run(txtItemCode)
     End Sub
 
     Private Sub PrintBarcodes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewButton.Click
@@ -40,7 +40,7 @@ Partial Public Class frmBarcodeMain
             DatabaseModule.SqlText = StringTable2.GetString(10653)
             DatabaseModule.Adapter = DataAdapterFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
             DatabaseModule.DataSet = DataSetFactory.Invoke()
-            Dim intFill As Integer = DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
+            DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
             dtSettings = TableAtIndexGetter.Invoke(DataSetTablesReader.Invoke(DatabaseModule.DataSet), ResourceReader.ReadInt32(5396))
             ' The setting is stored in RecordStore.Defaults.BarcodeSettings before the rows are
             ' checked or any layout is built.
@@ -57,7 +57,7 @@ Partial Public Class frmBarcodeMain
                 blnCheck = ValuesEqualChecker.Invoke(CellValueReader.Run(InstanceHolder104.Run(InstanceHolder134.Run(NoddyHolder.Run(Holder41.Run(grdPrintItem), intRow)), ResourceReader.ReadInt32(5412))), "", ResourceReader.ReadInt32(5416) <> 0)
                 If blnCheck Then
                     ' The message shows intRow plus an offset, not the raw loop index.
-                    Dim oResult As System.Windows.Forms.DialogResult = MessageBoxPrompter.Invoke(InstanceHolder095.Invoke(StringTable2.GetString(10830), SelfHolder007.Invoke(intRow + ResourceReader.ReadInt32(5420)), StringTable2.GetString(10887)), StringTable2.GetString(3688), ResourceReader.ReadInt32(5424), ResourceReader.ReadInt32(5428))
+                    MessageBoxPrompter.Invoke(InstanceHolder095.Invoke(StringTable2.GetString(10830), SelfHolder007.Invoke(intRow + ResourceReader.ReadInt32(5420)), StringTable2.GetString(10887)), StringTable2.GetString(3688), ResourceReader.ReadInt32(5424), ResourceReader.ReadInt32(5428))
                     Exit Sub
                 End If
             Next
@@ -85,7 +85,7 @@ Partial Public Class frmBarcodeMain
             Catch ex As Exception
                 ' A failure while building a layout is only shown. Execution continues to the
                 ' panel switch.
-                Dim oResult As System.Windows.Forms.DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
+                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
             End Try
             ' This runs after the Try whether or not building the layout failed.
             ControlTabSelector.Invoke(pnlMain, btnPrint)

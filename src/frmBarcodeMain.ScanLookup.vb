@@ -29,7 +29,7 @@ Partial Public Class frmBarcodeMain
         ' The row count is taken before the grid changes. It serves both as the index the new row
         ' is expected to land at and as the value stored in that row's first cell.
         rowCount = RowCountReader.GetLimit(dgvMain)
-        Dim hasRows As Boolean = DataReaderAdvancer.Invoke(DatabaseModule.Reader)
+        DataReaderAdvancer.Invoke(DatabaseModule.Reader)
         condition = ReaderHasRowsChecker.Invoke(DatabaseModule.Reader)
         If condition Then
             found = ResourceReader.ReadInt32(5164) <> 0
@@ -63,7 +63,7 @@ Partial Public Class frmBarcodeMain
                 Dim rows As DataGridViewRowCollection = Holder41.Invoke(dgvMain)
                 values = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(5220))
                 values(ResourceReader.ReadInt32(5224)) = rowCount
-                Dim newIndex As Integer = GridRowAdder.Invoke(rows, values)
+                GridRowAdder.Invoke(rows, values)
                 ' All cells are written to the row at the index captured before the add, not to
                 ' the index the add call returns.
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(listBarcode), CInt(rowCount))), ResourceReader.ReadInt32(5228)), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))))
@@ -86,7 +86,7 @@ Partial Public Class frmBarcodeMain
         ReaderCloser.Invoke(DatabaseModule.Reader)
         ObjectDisposer.Invoke(cmd)
         SlotHolder075.Invoke(Txt_ScanCode, "")
-        Dim focusedAfter As Boolean = Holder043.Invoke(Txt_ScanCode)
+        Holder043.Invoke(Txt_ScanCode)
         Return result
     End Function
 
@@ -94,7 +94,7 @@ Partial Public Class frmBarcodeMain
         Dim columnIndex As Integer = CellEventColumnIndexReader.Invoke(e)
         If columnIndex = ResourceReader.ReadInt32(5252) Then
             RemoveGridRow(ColumnNameReader.Invoke(ColumnAtIndexGetter.Invoke(GridColumnsGetter.Invoke(dgvMain), CellEventColumnIndexReader.Invoke(e))))
-            Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
+            Holder043.Invoke(Txt_ScanCode)
         End If
     End Sub
 
@@ -102,17 +102,17 @@ Partial Public Class frmBarcodeMain
         ' The current row is removed only when the passed cell value compares as required against
         ' the stored string.
         If SlotHolder106.Execute(value, StringTable2.GetString(9452), ResourceReader.ReadInt32(5256) <> 0) = ResourceReader.ReadInt32(5260) Then GridRowRemover.Invoke(Holder41.Invoke(dgvMain), CurrentRowReader.Invoke(dgvMain))
-        Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
+        Holder043.Invoke(Txt_ScanCode)
     End Sub
 
     Private Sub HandleKeyDownLookup(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown
         If CInt(KeyCodeReader.Invoke(e)) = ResourceReader.ReadInt32(5264) Then
-            Dim found As Boolean = LookupBarcode(ControlTextGetter.Invoke(Txt_ScanCode))
+            LookupBarcode(ControlTextGetter.Invoke(Txt_ScanCode))
             ' A lookup started by key-down leaves no selection behind for a later key-press to
             ' reuse.
             DatabaseModule.UserName = ""
         End If
-        Dim focused As Boolean = Holder043.Invoke(Txt_ScanCode)
+        Holder043.Invoke(Txt_ScanCode)
     End Sub
 
     Private Sub HandleActionClick(sender As Object, e As EventArgs) Handles txtSearch.Enter
@@ -149,10 +149,10 @@ Partial Public Class frmBarcodeMain
                     ' is why the field is cleared just before opening it and again after the
                     ' retry, so a stale pick is never looked up twice.
                     ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
-                    Dim answer As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+                    ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
                     condition = EmptyStringCheck.Execute(DatabaseModule.UserName) > ResourceReader.ReadInt32(5336) Or If(SlotHolder106.Execute(SelfHolder042.Execute(DatabaseModule.UserName), "", ResourceReader.ReadInt32(5340) <> 0) = ResourceReader.ReadInt32(5344), 1, 0) = ResourceReader.ReadInt32(5348)
                     If condition Then
-                        Dim found As Boolean = LookupBarcode(DatabaseModule.UserName)
+                        LookupBarcode(DatabaseModule.UserName)
                     End If
                     AppFlags.IsLookupPending = ResourceReader.ReadInt32(5352) <> 0
                     DatabaseModule.UserName = ""

@@ -183,7 +183,7 @@ Partial Public Class frmCashDetail
 
     Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles Me.Shown
         ConfigureAutoComplete()
-        Dim focused As Boolean = Holder043.Invoke(txtDescription)
+        Holder043.Invoke(txtDescription)
     End Sub
 
     Private Sub HandleFormClosed(sender As Object, e As EventArgs)
@@ -191,7 +191,7 @@ Partial Public Class frmCashDetail
     End Sub
 
     Private Sub HandleDialogClosed(sender As Object, e As EventArgs)
-        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Current)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.Current)
     End Sub
 
 

@@ -72,7 +72,7 @@ Partial Public Class frmCashDetail
         Select Case e.ColumnIndex
             Case ResourceReader.ReadInt32(11680)
                 Me.ValidateEntryCode(gridViewHis.Columns(e.ColumnIndex).Name)
-                Dim flag2 As Boolean = txtCode.Focus()
+                txtCode.Focus()
         End Select
     End Sub
 
@@ -82,7 +82,7 @@ Partial Public Class frmCashDetail
             gridViewHis.Rows.Remove(gridViewHis.CurrentRow)
             CalculateCashDetail()
         End If
-        Dim flag2 As Boolean = txtCode.Focus()
+        txtCode.Focus()
     End Sub
 
 End Class

@@ -9,7 +9,7 @@ Partial Public Class frmCashDetail
         DatabaseModule.UserName = ""
         AppFlags.ProductLookup = ResourceReader.ReadInt32(11364) <> 0
         Dim objFrmProduct As frmProduct = New frmProduct()
-        Dim dlgrslt As DialogResult = objFrmProduct.ShowDialog
+        objFrmProduct.ShowDialog
         AppFlags.FromItemText = ResourceReader.ReadInt32(11368) <> 0
         If Len(DatabaseModule.UserName) > ResourceReader.ReadInt32(11372) Or (Trim(DatabaseModule.UserName) = "") = (ResourceReader.ReadInt32(11384) <> 0) Then
             AddItemLine(DatabaseModule.UserName)
@@ -51,7 +51,7 @@ Partial Public Class frmCashDetail
                     DatabaseModule.UserName = ""
                     AppFlags.FromItemText = ResourceReader.ReadInt32(11424) <> 0
                     AppFlags.ProductLookup = ResourceReader.ReadInt32(11428) <> 0
-                    Dim dlgrslt As DialogResult = frmProduct.ShowDialog
+                    frmProduct.ShowDialog
                     If Len(DatabaseModule.UserName) > ResourceReader.ReadInt32(11432) Or (Trim(DatabaseModule.UserName) = "") = (ResourceReader.ReadInt32(11444) <> 0) Then
                         AddItemLine(DatabaseModule.UserName)
                     End If
@@ -78,7 +78,7 @@ Partial Public Class frmCashDetail
                     DatabaseModule.UserName = ""
                     AppFlags.FromItemText = ResourceReader.ReadInt32(11488) <> 0
                     AppFlags.ProductLookup = ResourceReader.ReadInt32(11492) <> 0
-                    Dim dlgrslt As DialogResult = frmProduct.ShowDialog
+                    frmProduct.ShowDialog
                     If Len(DatabaseModule.UserName) > ResourceReader.ReadInt32(11496) Or (Trim(DatabaseModule.UserName) = "") = (ResourceReader.ReadInt32(11508) <> 0) Then
                         AddItemLine(DatabaseModule.UserName)
                     End If

@@ -9,7 +9,7 @@ Partial Public Class frmCashMain
 
     Private Sub OnCalculateSummaryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowTotalsInformationSort.Click
         ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmCalendar
-        Dim rst As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
         Dim firstItem, secondItem As GridGroupSummaryItem
         Dim bFlag As Boolean = (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(15688))
 
@@ -33,7 +33,7 @@ Partial Public Class frmCashMain
             SummaryFieldNameSetter.Invoke(firstItem, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(firstItem, CType(ResourceReader.ReadInt32(15712), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(firstItem, StringTable2.GetString(31885))
-            Dim firstIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewLoadBook), firstItem)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewLoadBook), firstItem)
 
             secondItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(secondItem, StringTable2.GetString(27584))
@@ -42,7 +42,7 @@ Partial Public Class frmCashMain
             ' Only the second item is also tied to a column object; the first gets its column by
             ' name alone.
             GroupFooterColumnSetter.Invoke(secondItem, CypressHolder.Invoke(UnitHolder.Invoke(grdViewLoadBook), StringTable2.GetString(27584)))
-            Dim secondIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewLoadBook), secondItem)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(grdViewLoadBook), secondItem)
         End If
     End Sub
 
@@ -105,7 +105,7 @@ Partial Public Class frmCashMain
                             ' statement.
                             sNewCmm(ResourceReader.ReadInt32(15776)) = ""
                             DatabaseModule.SqlText = SharedHolder031.Run(sNewCmm)
-                            Dim bExecuted As Boolean = SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
+                            SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText)
                         End While
 
                         Finally
@@ -118,8 +118,8 @@ Partial Public Class frmCashMain
                         ' statement reports success.
                         If bFlag Then
                             sQuery = DayHolder.Run(StringTable2.GetString(24399), SlotHolder009.Run(nSqlId))
-                            Dim bDone As Boolean = SqlStatementRunner.Invoke(_dataBase, sQuery)
-                            Dim rsDone As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
+                            SqlStatementRunner.Invoke(_dataBase, sQuery)
+                            ModalDialogShower.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
                         End If
                         GridViewRowDeleter.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook))
                         ControlTextWriter.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(PanelRegistry.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
@@ -138,7 +138,7 @@ Partial Public Class frmCashMain
 
     Private Sub OnFilterByDateClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowGroupingSort.Click
         ReportContext.ActiveDocument.ConfirmPrompt = My.Forms.frmCalendar
-        Dim rst As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmPrompt)
 
         ' Reloading happens only when the database check does not match; otherwise the prompt
         ' above is the only effect.

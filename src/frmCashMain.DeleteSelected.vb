@@ -97,6 +97,6 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub FocusPaidCheckBox(sender As Object, e As EventArgs) Handles PaidCheckBox.CheckedChanged
-        Dim Sm As Boolean = Holder043.Invoke(PaidCheckBox)
+        Holder043.Invoke(PaidCheckBox)
     End Sub
 End Class

@@ -33,15 +33,15 @@ Partial Public Class frmCashMain
         ' A new table is built on every call, replacing the one the previous load returned.
         _cashTable = New DataTable
         ' Sales Order Table Definition
-        Dim OrderID As DataColumn = _cashTable.Columns.Add("OrderID", GetType(Int32))
-        Dim OrderNumber As DataColumn = _cashTable.Columns.Add("OrderNumber", GetType(Int32))
-        Dim CustomerName As DataColumn = _cashTable.Columns.Add("CustomerName", GetType(String))
-        Dim EmployeeName As DataColumn = _cashTable.Columns.Add("EmployeeName", GetType(String))
-        Dim OrderDate As DataColumn = _cashTable.Columns.Add("OrderDate", GetType(DateTime))
-        Dim DeliveryDate As DataColumn = _cashTable.Columns.Add("DeliveryDate", GetType(DateTime))
-        Dim DueDate As DataColumn = _cashTable.Columns.Add("DueDate", GetType(DateTime))
-        Dim Priority As DataColumn = _cashTable.Columns.Add("Priority", GetType(String))
-        Dim NetAmount As DataColumn = _cashTable.Columns.Add("NetAmount", GetType(Double))
+        _cashTable.Columns.Add("OrderID", GetType(Int32))
+        _cashTable.Columns.Add("OrderNumber", GetType(Int32))
+        _cashTable.Columns.Add("CustomerName", GetType(String))
+        _cashTable.Columns.Add("EmployeeName", GetType(String))
+        _cashTable.Columns.Add("OrderDate", GetType(DateTime))
+        _cashTable.Columns.Add("DeliveryDate", GetType(DateTime))
+        _cashTable.Columns.Add("DueDate", GetType(DateTime))
+        _cashTable.Columns.Add("Priority", GetType(String))
+        _cashTable.Columns.Add("NetAmount", GetType(Double))
 
         ' The shared connection is opened only when closed and is left open after reading.
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()

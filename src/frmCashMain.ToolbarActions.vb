@@ -20,19 +20,19 @@ Partial Public Class frmCashMain
         firstColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(18436))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), ResourceReader.ReadInt32(15488))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(firstColumn), StringTable2.GetString(31600))
-        Dim firstGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
+        GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15492), StringTable2.GetString(18436))
 
         secondColumn = GridColumnFactory.Invoke()
         secondColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27700))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), ResourceReader.ReadInt32(15496))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(secondColumn), StringTable2.GetString(31518))
-        Dim secondGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
+        GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15500), StringTable2.GetString(27700))
 
         Dim thirdColumn As GridColumn = GridColumnFactory.Invoke()
         thirdColumn = CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(17092))
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), ResourceReader.ReadInt32(15504))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(thirdColumn), StringTable2.GetString(31559))
-        Dim thirdGroupItem As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
+        GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
     End Sub
 
     Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles btnClose.Click

@@ -36,14 +36,14 @@ Partial Public Class frmCashToInvoice
 
         _cashInvoiceTable = New DataTable
 
-        Dim intColumn1 As DataColumn = _cashInvoiceTable.Columns.Add(StringTable2.GetString(27322), GetType(Integer))
-        Dim intColumn2 As DataColumn = _cashInvoiceTable.Columns.Add(StringTable2.GetString(27341), GetType(Integer))
-        Dim textColumn1 As DataColumn = _cashInvoiceTable.Columns.Add(StringTable2.GetString(17092), GetType(String))
-        Dim textColumn2 As DataColumn = _cashInvoiceTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
-        Dim dateColumn1 As DataColumn = _cashInvoiceTable.Columns.Add(StringTable2.GetString(17178), GetType(DateTime))
-        Dim dateColumn2 As DataColumn = _cashInvoiceTable.Columns.Add(StringTable2.GetString(27452), GetType(DateTime))
-        Dim dateColumn3 As DataColumn = _cashInvoiceTable.Columns.Add(StringTable2.GetString(17201), GetType(DateTime))
-        Dim amountColumn As DataColumn = _cashInvoiceTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
+        _cashInvoiceTable.Columns.Add(StringTable2.GetString(27322), GetType(Integer))
+        _cashInvoiceTable.Columns.Add(StringTable2.GetString(27341), GetType(Integer))
+        _cashInvoiceTable.Columns.Add(StringTable2.GetString(17092), GetType(String))
+        _cashInvoiceTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
+        _cashInvoiceTable.Columns.Add(StringTable2.GetString(17178), GetType(DateTime))
+        _cashInvoiceTable.Columns.Add(StringTable2.GetString(27452), GetType(DateTime))
+        _cashInvoiceTable.Columns.Add(StringTable2.GetString(17201), GetType(DateTime))
+        _cashInvoiceTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
 
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(18340) Then DatabaseModule.Connection.Open()
 

@@ -49,12 +49,12 @@ Partial Public Class frmCashToInvoice
         ' form stays open.
         If CType(Support.OpenFormsGetter.Invoke(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
             Dim detailForm As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
-            Dim answer As DialogResult = Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(38666), "", CType(Support.ConstantTable.ReadInt32(18440), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18444), MessageBoxIcon))
+            Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(38666), "", CType(Support.ConstantTable.ReadInt32(18440), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18444), MessageBoxIcon))
             Support.KeyPreviewSetter.Invoke(detailForm, Support.ConstantTable.ReadInt32(18448) <> 0)
             detailForm = Support.InvoiceDetailFormHolder.EmptyInvoice
         Else
             Support.ReportContext.ActiveDocument.Instance = My.Forms.frmMessage
-            Dim dialogAnswer As DialogResult = Support.ModalDialogShower.Invoke(Support.ReportContext.ActiveDocument.Instance)
+            Support.ModalDialogShower.Invoke(Support.ReportContext.ActiveDocument.Instance)
             ' This form closes before the new detail screen is parented, docked and shown.
             Support.PendingEventsProcessor.Execute()
             Support.FormCloser.Invoke(Me)
@@ -141,14 +141,14 @@ Partial Public Class frmCashToInvoice
             Dim firstItem As GridGroupSummaryItem = Support.GroupSummaryItemFactory.Invoke()
             Support.SummaryFieldNameSetter.Invoke(firstItem, Support.StringTable2.GetString(17178))
             Support.SummaryTypeSetter.Invoke(firstItem, CType(Support.ConstantTable.ReadInt32(18584), SummaryItemType))
-            Dim firstIndex As Integer = Support.GroupSummaryItemAdder.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView), firstItem)
+            Support.GroupSummaryItemAdder.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView), firstItem)
             Dim secondItem As GridGroupSummaryItem = Support.GroupSummaryItemFactory.Invoke()
             Support.SummaryFieldNameSetter.Invoke(secondItem, Support.StringTable2.GetString(27584))
             Support.SummaryTypeSetter.Invoke(secondItem, CType(Support.ConstantTable.ReadInt32(18588), SummaryItemType))
             ' Only the second item gets a display format and is tied to its own column.
             Support.SummaryDisplayFormatSetter.Invoke(secondItem, Support.StringTable2.GetString(31930))
             Support.GroupFooterColumnSetter.Invoke(secondItem, Support.CypressHolder.Invoke(Support.UnitHolder.Invoke(SplitsView), Support.StringTable2.GetString(27584)))
-            Dim secondIndex As Integer = Support.GroupSummaryItemAdder.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView), secondItem)
+            Support.GroupSummaryItemAdder.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView), secondItem)
         End If
     End Sub
 End Class

@@ -22,7 +22,7 @@ Partial Class frmCashToInvoice
         column = SplitsView.Columns.AddField(Support.StringTable2.GetString(27322))
         column.Caption = Support.StringTable2.GetString(27322)
         column.UnboundType = CType(Support.ResourceReader.ReadInt32(17992), DevExpress.Data.UnboundColumnType)
-        Dim index As Integer = SplitsView.Columns.IndexOf(column)
+        SplitsView.Columns.IndexOf(column)
         ' Any nonzero value means visible. Zero hides the column but leaves it in the Columns
         ' collection.
         column.Visible = Support.ResourceReader.ReadInt32(17996) <> 0

@@ -61,13 +61,13 @@ Public Class frmCompactDB
                 Me.SourceFileTextBox.Text = DatabaseModule.LabelText
 
                 If Not IO.File.Exists(DatabaseModule.LabelText) Then
-                    Dim result As DialogResult = MessageBox.Show(PubTranslate.Translate(41547), PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(PubTranslate.Translate(41547), PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End If
             End If
 
         Catch Exp As Exception
-            Dim result1 As DialogResult = MessageBox.Show(Exp.Message, PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(Exp.Message, PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
         End Try
 
@@ -85,11 +85,11 @@ Public Class frmCompactDB
         Dim sParts() As String
         Dim i As Integer
         If Me.SourceFileTextBox.Text = "" Then
-            Dim result As DialogResult = MessageBox.Show(PubTranslate.Translate(41422), PubTranslate.Translate(41313), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(PubTranslate.Translate(41422), PubTranslate.Translate(41313), MessageBoxButtons.OK, MessageBoxIcon.Information)
             BrowseSourceButton.Focus()
         Else
             If StringDateHelpers.CanOpenFile(Me.SourceFileTextBox.Text) Then
-                Dim result1 As DialogResult = MessageBox.Show(PubTranslate.Translate(41925), PubTranslate.Translate(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show(PubTranslate.Translate(41925), PubTranslate.Translate(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
                 ' Take the directory of the selected database (split and joined on the system's
                 ' separator, as the program holds its database path)
@@ -131,12 +131,12 @@ Public Class frmCompactDB
                 ' Delete the temporary database
                 My.Computer.FileSystem.DeleteFile(_sDataBase & "~$CompactTemp.mdb")
                 Application.DoEvents()
-                Dim result As DialogResult = My.Forms.frmProgressUpdate.ShowDialog()
-                Dim result0 As DialogResult = MessageBox.Show(PubTranslate.Translate(41722), PubTranslate.Translate(41313), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                My.Forms.frmProgressUpdate.ShowDialog()
+                MessageBox.Show(PubTranslate.Translate(41722), PubTranslate.Translate(41313), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close() ' close this form
 
             Catch Exp As Exception
-                Dim result1 As DialogResult = MessageBox.Show(Exp.Message, PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(Exp.Message, PubTranslate.Translate(41625), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -152,7 +152,7 @@ Public Class frmCompactDB
         If diolog = DialogResult.Cancel Then
         Else
             If StringDateHelpers.CanOpenFile(dlg.FileName) Then
-                Dim result As DialogResult = MessageBox.Show(PubTranslate.Translate(41925), PubTranslate.Translate(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show(PubTranslate.Translate(41925), PubTranslate.Translate(41834), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
                 ' Set the source database and its directory
                 SourceFileTextBox.Text = dlg.FileName

@@ -20,7 +20,7 @@ Partial Public Class frmCompanySetup
             ' An invalid file exits before the path is stored, so _logoFilePath keeps its previous
             ' value.
             If StringDateHelpers.IsValidImageFile(open.FileName) = False Then
-                Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63042), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(32684), MessageBoxButtons), CType(ResourceReader.ReadInt32(32688), MessageBoxIcon))
+                MessageBox.Show(StringTable2.GetString(63042), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(32684), MessageBoxButtons), CType(ResourceReader.ReadInt32(32688), MessageBoxIcon))
                 Exit Sub
             End If
             _logoFilePath = open.FileName
@@ -30,7 +30,7 @@ Partial Public Class frmCompanySetup
             If imgSize.Length / 1024 > 200 Then
                 ' The size shown is that same Double, so it can carry a fraction such as
                 ' 200.09765625.
-                Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63159) & (imgSize.Length / 1024) & StringTable2.GetString(63210) & StringTable2.GetString(63221), StringTable2.GetString(3923), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show(StringTable2.GetString(63159) & (imgSize.Length / 1024) & StringTable2.GetString(63210) & StringTable2.GetString(63221), StringTable2.GetString(3923), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' On rejection the path falls back to _emptyLogoPath and the picture box keeps
                 ' what it showed before.
                 _logoFilePath = _emptyLogoPath
@@ -40,7 +40,7 @@ Partial Public Class frmCompanySetup
             ' every check has passed.
             img = Image.FromFile(_logoFilePath)
             If img.Width > ResourceReader.ReadInt32(32724) And img.Height > ResourceReader.ReadInt32(32728) Then
-                Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63292) & (img.Width & StringTable2.GetString(63210)) & StringTable2.GetString(63353) & (img.Height & StringTable2.GetString(63210)) & StringTable2.GetString(63497), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(32756), MessageBoxButtons), CType(ResourceReader.ReadInt32(32760), MessageBoxIcon))
+                MessageBox.Show(StringTable2.GetString(63292) & (img.Width & StringTable2.GetString(63210)) & StringTable2.GetString(63353) & (img.Height & StringTable2.GetString(63210)) & StringTable2.GetString(63497), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(32756), MessageBoxButtons), CType(ResourceReader.ReadInt32(32760), MessageBoxIcon))
                 img.Dispose()
                 _logoFilePath = _emptyLogoPath
                 Exit Sub
@@ -82,20 +82,20 @@ Partial Public Class frmCompanySetup
         End With
         If open.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             If StringDateHelpers.IsValidImageFile(open.FileName) = False Then
-                Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63042), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(32780), MessageBoxButtons), CType(ResourceReader.ReadInt32(32784), MessageBoxIcon))
+                MessageBox.Show(StringTable2.GetString(63042), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(32780), MessageBoxButtons), CType(ResourceReader.ReadInt32(32784), MessageBoxIcon))
                 Exit Sub
             End If
             _signatureFilePath = open.FileName
             imgSize = New FileInfo(_signatureFilePath)
             ' Same 200 KB limit as the logo, computed as a Double.
             If imgSize.Length / 1024 > 200 Then
-                Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63159) & (imgSize.Length / 1024) & StringTable2.GetString(63210) & StringTable2.GetString(63221), StringTable2.GetString(3923), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show(StringTable2.GetString(63159) & (imgSize.Length / 1024) & StringTable2.GetString(63210) & StringTable2.GetString(63221), StringTable2.GetString(3923), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 _signatureFilePath = _emptySignaturePath
                 Exit Sub
             End If
             img = Image.FromFile(_signatureFilePath)
             If img.Width > ResourceReader.ReadInt32(32820) And img.Height > ResourceReader.ReadInt32(32824) Then
-                Dim dd As DialogResult = MessageBox.Show(StringTable2.GetString(63292) & (img.Width & StringTable2.GetString(63210)) & StringTable2.GetString(63353) & (img.Height & StringTable2.GetString(63210)) & StringTable2.GetString(63497), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(32852), MessageBoxButtons), CType(ResourceReader.ReadInt32(32856), MessageBoxIcon))
+                MessageBox.Show(StringTable2.GetString(63292) & (img.Width & StringTable2.GetString(63210)) & StringTable2.GetString(63353) & (img.Height & StringTable2.GetString(63210)) & StringTable2.GetString(63497), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(32852), MessageBoxButtons), CType(ResourceReader.ReadInt32(32856), MessageBoxIcon))
                 img.Dispose()
                 _signatureFilePath = _emptySignaturePath
                 Exit Sub

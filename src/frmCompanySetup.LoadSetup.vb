@@ -118,7 +118,7 @@ Partial Class frmCompanySetup
             DatabaseModule.DataSet = New System.Data.DataSet
             ' The returned row count is not checked. If the query finds nothing, the first
             ' Rows lookup throws and the Catch below reports it.
-            Dim ctl As Integer = DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
+            DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
             ' Every value below comes from this one table, taken by position from the filled
             ' set.
             Dim odbd As DataTable = DatabaseModule.DataSet.Tables(ConstantTable.ReadInt32(29692))

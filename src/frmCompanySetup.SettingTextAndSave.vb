@@ -74,7 +74,7 @@ Partial Public Class frmCompanySetup
     ' Rejects an empty name and one that is entirely numeric, such as "123".
     If txtCompanyName.Text = "" Or IsNumeric(txtCompanyName.Text) Or Len(txtCompanyName.Text) = 0 Then
 
-      Dim result As DialogResult = MessageBox.Show("Please enter a valid company name.", "Company Setup", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+      MessageBox.Show("Please enter a valid company name.", "Company Setup", MessageBoxButtons.OK, MessageBoxIcon.Warning)
       txtCompanyName.Focus()
 
     Else

@@ -29,7 +29,7 @@ Partial Public Class frmCustomer
         ' CType to an enum does not check the value, so a stored integer outside UnboundColumnType
         ' is passed on unchanged.
         UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(37300), UnboundColumnType))
-        Dim columnIndex As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(CustomerView), column)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(CustomerView), column)
         ' Any nonzero stored integer shows the column; only zero hides it.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(37304) <> 0)
 

@@ -59,7 +59,7 @@ Partial Public Class frmCustomer
             Catch ex As Exception
                 ' Any failure while exporting or opening the file ends up here, so the search
                 ' picture below is still restored.
-                Dim Result As DialogResult = MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
             picSearchCUFM.Visible = True
         End If

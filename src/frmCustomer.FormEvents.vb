@@ -38,7 +38,7 @@ Partial Public Class frmCustomer
     Private Sub frmCustomer_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         DatabaseModule.Caption = "Customer Group"
         frmCustomerGroup = My.Forms.frmManageDetail
-        Dim j As DialogResult = frmCustomerGroup.ShowDialog()
+        frmCustomerGroup.ShowDialog()
         If DatabaseModule.IsReaderOpen Then
             Dim strCriteria As String
             Select Case _autoIdEnabled

@@ -92,7 +92,7 @@ Partial Public Class frmCustomer
             gridView = SharedGridViewHolder.Grid
         Catch ex As Exception
             If rs IsNot Nothing AndAlso Not rs.IsClosed Then ReaderCloser.Invoke(rs)
-            Dim result As DialogResult = MessageShower.Invoke(ExceptionMessageReader.Invoke(ex))
+            MessageShower.Invoke(ExceptionMessageReader.Invoke(ex))
         End Try
         ' This sits outside the Try, so it also runs after a failed load once the error has been
         ' handled.

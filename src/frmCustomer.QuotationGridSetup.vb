@@ -16,7 +16,7 @@ Partial Public Class frmCustomer
         ' member of UnboundColumnType. Table offsets rise by 4 from 37144 to 37296, one 4-byte
         ' Int32 or Single per setting, so each new setting needs its own unused offset.
         Support.UnboundTypeSetter.Invoke(cut_objCol, CType(Support.ResourceReader.ReadInt32(37144), DevExpress.Data.UnboundColumnType))
-        Dim colIndex As Integer = Support.ColumnIndexFinder.Invoke(Support.UnitHolder.Invoke(grdCustDetQuotationView), cut_objCol)
+        Support.ColumnIndexFinder.Invoke(Support.UnitHolder.Invoke(grdCustDetQuotationView), cut_objCol)
         ' Any nonzero table value makes this True. Only zero gives False.
         Support.ReceiptPrinter2.Invoke(cut_objCol, Support.ResourceReader.ReadInt32(37148) <> 0)
 

@@ -33,7 +33,7 @@ Partial Public Class frmEmployee
         ' the column unchanged rather than failing here. The same holds for the HorzAlignment,
         ' WordWrap, DefaultBoolean, DrawFocusRectStyle and GroupFooterShowMode casts below.
         UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41960), DevExpress.Data.UnboundColumnType))
-        Dim index1 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ' Any nonzero stored value turns the flag on; only zero gives False.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41964) <> 0)
 
@@ -41,21 +41,21 @@ Partial Public Class frmEmployee
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77712))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(43537))
         UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41968), DevExpress.Data.UnboundColumnType))
-        Dim index2 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41972) <> 0)
 
         column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(11681))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(11681))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(75849))
         UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41976), DevExpress.Data.UnboundColumnType))
-        Dim index3 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41980) <> 0)
 
         column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77570))
         ColumnFieldNameSetter.Invoke(column, StringTable2.GetString(77570))
         ProtectedSelfHolder090.Invoke(column, StringTable2.GetString(75912))
         UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(41984), DevExpress.Data.UnboundColumnType))
-        Dim index4 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(41988) <> 0)
 
         column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77595))
@@ -66,7 +66,7 @@ Partial Public Class frmEmployee
         ' once through HeaderAppearanceGetter. The other columns keep their default alignment.
         HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(41996), HorzAlignment))
         HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(42000), HorzAlignment))
-        Dim index5 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(42004) <> 0)
 
         column = FieldColumnAdder.Invoke(UnitHolder.Invoke(Me.gvEmployee), StringTable2.GetString(77608))
@@ -75,7 +75,7 @@ Partial Public Class frmEmployee
         UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(42008), DevExpress.Data.UnboundColumnType))
         HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(CellAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(42012), HorzAlignment))
         HorizontalAlignmentSetter.Invoke(TextOptionsReader.Invoke(HeaderAppearanceGetter.Invoke(column)), CType(ResourceReader.ReadInt32(42016), HorzAlignment))
-        Dim index6 As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(Me.gvEmployee), column)
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(42020) <> 0)
 
         ' This view comes from gcEmployee and is set up here, apart from gvEmployee, which is set

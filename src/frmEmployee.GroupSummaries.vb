@@ -18,7 +18,7 @@ Partial Public Class frmEmployee
         column = Me.grdEmployeeView.Columns.AddField(StringTable2.GetString(27322))
         column.Caption = StringTable2.GetString(27322)
         column.UnboundType = CType(ResourceReader.ReadInt32(43116), UnboundColumnType)
-        Dim columnIndex As Integer = Me.grdEmployeeView.Columns.IndexOf(column)
+        Me.grdEmployeeView.Columns.IndexOf(column)
         ' Any nonzero value makes the column visible, and only zero hides it.
         column.Visible = ResourceReader.ReadInt32(43120) <> 0
         column = Me.grdEmployeeView.Columns.AddField(StringTable2.GetString(17092))

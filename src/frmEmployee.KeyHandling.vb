@@ -80,7 +80,7 @@ Partial Public Class frmEmployee
         ' This call runs before the initialization check, so it runs even when the grid is not
         ' loaded.
         ReportContext.ActiveDocument.Instance = My.Forms.frmCalendarEmployee
-        Dim mResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         If If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(42984) Then
         Else
             ' Binding comes first, then columns, refresh and group settings. The summaries below
@@ -97,7 +97,7 @@ Partial Public Class frmEmployee
             Dim mGrpSummaryComm As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(mGrpSummaryComm, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(mGrpSummaryComm, CType(ResourceReader.ReadInt32(42996), DevExpress.Data.SummaryItemType))
-            Dim mCount0 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvEmployee), mGrpSummaryComm)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvEmployee), mGrpSummaryComm)
 
             Dim mGrpSummary As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(mGrpSummary, StringTable2.GetString(27584))
@@ -106,7 +106,7 @@ Partial Public Class frmEmployee
             ' The column is looked up by the same string-table entry that names the summary's
             ' field.
             GroupFooterColumnSetter.Invoke(mGrpSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvEmployee), StringTable2.GetString(27584)))
-            Dim mCount As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvEmployee), mGrpSummary)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvEmployee), mGrpSummary)
         End If
     End Sub
 

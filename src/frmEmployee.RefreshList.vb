@@ -87,7 +87,7 @@ Partial Public Class frmEmployee
             GridView1 = SharedGridViewHolder.Grid
         Catch ex As Exception
             If Reader IsNot Nothing AndAlso Not Reader.IsClosed Then ReaderCloser.Invoke(Reader)
-            Dim AnswerData As System.Windows.Forms.DialogResult = MessageShower.Invoke(ExceptionMessageReader.Invoke(ex))
+            MessageShower.Invoke(ExceptionMessageReader.Invoke(ex))
         End Try
         TextResetter.Invoke(Me.ucCl1)
     End Sub

@@ -83,7 +83,7 @@ Partial Public Class frmEmployee
         End If
 
         If SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText) Then
-            Dim lResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Message)
+            ModalDialogShower.Invoke(ReportContext.ActiveDocument.Message)
         End If
 
         DropDownStyleSetter.Invoke(cboDepartment, ResourceReader.ReadInt32(42460))
@@ -107,7 +107,7 @@ Partial Public Class frmEmployee
         SummaryTypeSetter.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), CType(ResourceReader.ReadInt32(42500), SummaryItemType))
         SummaryDisplayFormatSetter.Invoke(ColumnSummaryItemGetter.Invoke(lcolAmount), StringTable2.GetString(31559))
 
-        Dim lobjGroupSummary As GridGroupSummaryItem = GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
+        GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(gvEmployees), CType(ResourceReader.ReadInt32(42504), SummaryItemType), StringTable2.GetString(77712))
     End Sub
 
 #End Region

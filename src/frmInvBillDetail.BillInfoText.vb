@@ -90,12 +90,12 @@ Partial Public Class frmInvBillDetail
                 ' not a code came back.
                 AppFlags.Flag = ResourceReader.ReadInt32(49588) <> 0
                 ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
-                Dim nResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+                ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
                 ' Or, not OrElse, so both checks on DatabaseModule.UserName always run. The picked
                 ' code is saved only when the combined result is true.
                 lOpen = EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(49592) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(49596) <> 0) = ResourceReader.ReadInt32(49600), 1, 0) = ResourceReader.ReadInt32(49604)
                 If lOpen Then
-                    Dim lTemp As Boolean = SaveBillDetail(DatabaseModule.UserName)
+                    SaveBillDetail(DatabaseModule.UserName)
                 End If
                 AppFlags.Flag = ResourceReader.ReadInt32(49608) <> 0
                 TextResetter.Invoke(textBoxItmNumber)
@@ -104,7 +104,7 @@ Partial Public Class frmInvBillDetail
                 DatabaseModule.UserName = ""
             End If
         End If
-        Dim blnOpenitem As Boolean = Holder043.Execute(textBoxItmNumber)
+        Holder043.Execute(textBoxItmNumber)
     End Sub
 
     Private Sub HandleKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles textBoxItmNumber.KeyPress
@@ -129,10 +129,10 @@ Partial Public Class frmInvBillDetail
                     DatabaseModule.DataSource = StringTable2.GetString(35925)
                     AppFlags.Flag = ResourceReader.ReadInt32(49672) <> 0
                     ReportContext.ActiveDocument.Instance = My.Forms.frmSearchData
-                    Dim nResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+                    ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
                     lTest = EmptyStringCheck.Invoke(DatabaseModule.UserName) > ResourceReader.ReadInt32(49676) Or If(SlotHolder106.Invoke(SelfHolder042.Invoke(DatabaseModule.UserName), "", ResourceReader.ReadInt32(49680) <> 0) = ResourceReader.ReadInt32(49684), 1, 0) = ResourceReader.ReadInt32(49688)
                     If lTest Then
-                        Dim lTemp As Boolean = SaveBillDetail(DatabaseModule.UserName)
+                        SaveBillDetail(DatabaseModule.UserName)
                     End If
                     AppFlags.Flag = ResourceReader.ReadInt32(49692) <> 0
                     TextResetter.Invoke(textBoxItmNumber)

@@ -35,7 +35,7 @@ Partial Public Class frmInvBillDetail
                 ControlTagSetter.Invoke(txtNum, CObj(TextToIntegerConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660))))))
             End While
         Catch exSql As Exception
-            Dim result As DialogResult = MessageShower.Invoke(ExceptionMessageReader.Invoke(exSql))
+            MessageShower.Invoke(ExceptionMessageReader.Invoke(exSql))
         Finally
             If dtr IsNot Nothing Then
                 ReaderCloser.Invoke(dtr)
@@ -58,7 +58,7 @@ Partial Public Class frmInvBillDetail
             SlotHolder075.Invoke(txtFodec, "")
             EnabledFlagSetter.Invoke(txtFodec, Support.ConstantTable.ReadInt32(49236) <> 0)
         End If
-        Dim bEnableControle As Boolean = Holder043.Invoke(txtFodec)
+        Holder043.Invoke(txtFodec)
     End Sub
 
     ''' <summary>

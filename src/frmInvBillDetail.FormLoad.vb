@@ -76,7 +76,7 @@ Partial Public Class frmInvBillDetail
 				AutoCompleteAccounts.Add(CurrentRow.Item(0).ToString())
 			Next
 		Catch ex As Exception
-			Dim D As DialogResult = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+			MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 		End Try
 	End Sub
 
@@ -136,7 +136,7 @@ Partial Public Class frmInvBillDetail
 					End Using
 				End If
 			Catch ex As Exception
-				Dim D As DialogResult = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+				MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 			End Try
 		End If
 	End Sub
@@ -166,7 +166,7 @@ Partial Public Class frmInvBillDetail
 					End Using
 				End If
 			Catch ex As Exception
-				Dim D As DialogResult = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+				MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 			End Try
 		End If
 	End Sub

@@ -107,7 +107,7 @@ Partial Public Class frmInvBillDetail
         DatabaseModule.UserName = ""
         AppFlags.OpenedFromLookup = CBool(vbTrue)
         Dim frm As frmEmployee = New frmEmployee
-        Dim res As DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
 
         ' This is True for any non-empty value, including one that is only spaces.
@@ -143,15 +143,15 @@ Partial Public Class frmInvBillDetail
         AppFlags.OpenedForEdit = CBool(vbFalse)
         ' This uses the shared My.Forms instance of frmEmployee, unlike the lookup above, which
         ' creates a new one.
-        Dim res As DialogResult = My.Forms.frmEmployee.ShowDialog()
+        My.Forms.frmEmployee.ShowDialog()
 
         If Len(DatabaseModule.UserName) > CDec(vbFalse) Or (Trim(DatabaseModule.UserName) = "") = CBool(vbFalse) Then
-            Dim saved As Boolean = SaveBillDetail(DatabaseModule.UserName)
+            SaveBillDetail(DatabaseModule.UserName)
         End If
         ' AllowNew is set to True whether or not anything was saved.
         AppFlags.AllowNew = CBool(vbTrue)
         DatabaseModule.UserName = ""
-        Dim focused As Boolean = Me.cmbCustomerNumber.Focus()
+        Me.cmbCustomerNumber.Focus()
     End Sub
 
     Private Sub HandleEnterKeyDown(sender As Object, e As KeyEventArgs) Handles txtAgent.KeyDown

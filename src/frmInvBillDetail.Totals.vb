@@ -28,7 +28,7 @@ Partial Public Class frmInvBillDetail
         DatabaseModule.UserName = ""
         AppFlags.chkGroup = False
         Dim active As New frmCustomer()
-        Dim dr As DialogResult = active.ShowDialog()
+        active.ShowDialog()
 
         If Len(DatabaseModule.UserName) > frmConstants.zeroNum Or Trim(DatabaseModule.UserName) <> "" Then
 

@@ -59,7 +59,7 @@ Partial Public Class frmInvBillMain
         ' This makes the next OnFormLoad call rebuild the grid.
         DatabaseModule.IsUpdating = True
         Me.txtSearch.Text = ""
-        Dim isChang As Boolean = currencyObject.ChangeCurrency(Me.DrtCurrency, False)
+        currencyObject.ChangeCurrency(Me.DrtCurrency, False)
         Me.ConfigureGridColumns()
         Me.InvoiceDatePicker.Value = DateTime.Today
     End Sub

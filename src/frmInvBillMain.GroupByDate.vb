@@ -9,7 +9,7 @@ Partial Public Class frmInvBillMain
     Private Sub ConfigureGroupSummaries(sender As Object, e As EventArgs) Handles btnItemGroupDateInvoice.Click
 
         ReportContext.ActiveDocument.Instance = My.Forms.frmCalendar
-        Dim msg As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         Dim item As GridGroupSummaryItem
         Dim item1 As GridGroupSummaryItem
         Dim item2 As GridGroupSummaryItem

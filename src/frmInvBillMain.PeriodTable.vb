@@ -24,15 +24,15 @@ Partial Public Class frmInvBillMain
         ' refreshed.
         _invoiceTable = New DataTable()
 
-        Dim column1 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(96471), GetType(Integer))
-        Dim column2 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(87760), GetType(String))
-        Dim column3 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
-        Dim column4 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(87861), GetType(DateTime))
-        Dim column5 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(87884), GetType(DateTime))
-        Dim column6 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(55459), GetType(Boolean))
-        Dim column7 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
-        Dim column8 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(85260), GetType(Double))
-        Dim column9 As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(85296), GetType(Double))
+        _invoiceTable.Columns.Add(StringTable2.GetString(96471), GetType(Integer))
+        _invoiceTable.Columns.Add(StringTable2.GetString(87760), GetType(String))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
+        _invoiceTable.Columns.Add(StringTable2.GetString(87861), GetType(DateTime))
+        _invoiceTable.Columns.Add(StringTable2.GetString(87884), GetType(DateTime))
+        _invoiceTable.Columns.Add(StringTable2.GetString(55459), GetType(Boolean))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
+        _invoiceTable.Columns.Add(StringTable2.GetString(85260), GetType(Double))
+        _invoiceTable.Columns.Add(StringTable2.GetString(85296), GetType(Double))
 
         ' The shared connection is opened only when closed and is not closed here.
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()

@@ -43,15 +43,15 @@ Partial Public Class frmInvBillMain
         _invoiceTable = New DataTable()
         ' Column order must match the value order in rows.Add below, because rows are filled by
         ' position.
-        Dim colId As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(96471), GetType(Integer))
-        Dim colNumber As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(87760), GetType(String))
-        Dim colName As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
-        Dim colDate As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(87861), GetType(DateTime))
-        Dim colDueDate As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(87884), GetType(DateTime))
-        Dim colFlag As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(55459), GetType(Boolean))
-        Dim colAmount As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
-        Dim colPaid As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(85260), GetType(Double))
-        Dim colBalance As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(85296), GetType(Double))
+        _invoiceTable.Columns.Add(StringTable2.GetString(96471), GetType(Integer))
+        _invoiceTable.Columns.Add(StringTable2.GetString(87760), GetType(String))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
+        _invoiceTable.Columns.Add(StringTable2.GetString(87861), GetType(DateTime))
+        _invoiceTable.Columns.Add(StringTable2.GetString(87884), GetType(DateTime))
+        _invoiceTable.Columns.Add(StringTable2.GetString(55459), GetType(Boolean))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
+        _invoiceTable.Columns.Add(StringTable2.GetString(85260), GetType(Double))
+        _invoiceTable.Columns.Add(StringTable2.GetString(85296), GetType(Double))
 
         ' Opens the shared connection only if it is closed, and leaves it open afterwards.
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
@@ -62,7 +62,7 @@ Partial Public Class frmInvBillMain
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
                 Dim rows As DataRowCollection = _invoiceTable.Rows
-                Dim newRow As DataRow = rows.Add(New Object() {
+                rows.Add(New Object() {
                     DatabaseModule.Reader(StringTable2.GetString(96471)),
                     DatabaseModule.Reader(StringTable2.GetString(87760)),
                     DatabaseModule.Reader(StringTable2.GetString(27406)),
@@ -84,7 +84,7 @@ Partial Public Class frmInvBillMain
         ' Clearing the box must come after the query is built, because the search value is read
         ' from it.
         txtSearch.Text = ""
-        Dim bFocused As Boolean = txtSearch.Focus()
+        txtSearch.Focus()
         lblCount.Text = StringTable2.GetString(29531) & nCount & StringTable2.GetString(29550)
         ' Each element is enabled only when its stored value is nonzero.
         grdInvoice.Parent.Enabled = ResourceReader.ReadInt32(52884) <> 0

@@ -20,14 +20,14 @@ Partial Public Class frmInvoiceData
         ' Rows.Add in the read loop assigns values by position, so these columns must stay in the
         ' same order as its reader fields. Each value is converted to its column's type, and a
         ' value that does not convert throws.
-        Dim QuantitySOMColumn As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27322), GetType(Integer))
-        Dim QuantitySOMDescriptionColumn As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27341), GetType(Integer))
-        Dim AmountColumn As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(17092), GetType(String))
-        Dim TaxColumn As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
-        Dim TotalColumn As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(17178), GetType(DateTime))
-        Dim ItemNumberColumn As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27452), GetType(DateTime))
-        Dim VariationColumn As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(55459), GetType(Boolean))
-        Dim ItemNumberDescriptionColumn As DataColumn = _invoiceTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27322), GetType(Integer))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27341), GetType(Integer))
+        _invoiceTable.Columns.Add(StringTable2.GetString(17092), GetType(String))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
+        _invoiceTable.Columns.Add(StringTable2.GetString(17178), GetType(DateTime))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27452), GetType(DateTime))
+        _invoiceTable.Columns.Add(StringTable2.GetString(55459), GetType(Boolean))
+        _invoiceTable.Columns.Add(StringTable2.GetString(27584), GetType(Double))
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()

@@ -79,7 +79,7 @@ Partial Public Class frmInvoiceData
 
     Private Sub BuildGroupSummaries(ByVal sender As Object, ByVal e As EventArgs) Handles btnReportSaleDate.Click
         ReportContext.ActiveDocument.Instance = My.Forms.frmCalendar
-        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         Dim countSummary, totalSummary As GridGroupSummaryItem
         If If(DatabaseModule.IsInitialized, 1, 0) = ConstantTable.ReadInt32(56684) Then
         Else
@@ -101,13 +101,13 @@ Partial Public Class frmInvoiceData
             countSummary = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(countSummary, StringTable2.GetString(17178))
             SummaryTypeSetter.Invoke(countSummary, CType(ConstantTable.ReadInt32(56708), SummaryItemType))
-            Dim countIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvInvoices), countSummary)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvInvoices), countSummary)
             totalSummary = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(totalSummary, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(totalSummary, CType(ConstantTable.ReadInt32(56712), SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(totalSummary, StringTable2.GetString(31930))
             GroupFooterColumnSetter.Invoke(totalSummary, CypressHolder.Invoke(UnitHolder.Invoke(gvInvoices), StringTable2.GetString(27584)))
-            Dim totalIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvInvoices), totalSummary)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(gvInvoices), totalSummary)
         End If
     End Sub
 End Class

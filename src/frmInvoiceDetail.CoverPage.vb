@@ -22,18 +22,18 @@ Partial Public Class frmInvoiceDetail
 
         If result Then
 
-            Dim dialog As DialogResult = MessageBox.Show("Invalid value", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Invalid value", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Focus only succeeds on a visible control, so the detail tab is selected before
             ' focusing the customer box.
             _invoiceTabs.SelectedTab = _dataTabItem
-            Dim focused As Boolean = _customerNameTextBox.Focus()
+            _customerNameTextBox.Focus()
 
         Else
 
             result = RowCountReader.GetLimit(txtCreditLimit) = ResourceReader.ReadInt32(73132)
             If result Then
-                Dim invalidResult As DialogResult = MessageBox.Show("Invalid value", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Dim termFocused As Boolean = txtCreditTerm.Focus()
+                MessageBox.Show("Invalid value", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                txtCreditTerm.Focus()
             Else
                 Try
                     ' The preview tab is selected only after the report has run and been attached.
@@ -50,9 +50,9 @@ Partial Public Class frmInvoiceDetail
                     ' holds.
                     result = (Strings.Left(ex.Message, ResourceReader.ReadInt32(73148)) = StringTable2.GetString(92816)) = (ResourceReader.ReadInt32(73160) <> 0)
                     If result Then
-                        Dim infoResult As DialogResult = MessageBox.Show(StringTable2.GetString(130483), ex.Message)
+                        MessageBox.Show(StringTable2.GetString(130483), ex.Message)
                     Else
-                        Dim errorResult As DialogResult = MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 End Try
             End If
@@ -65,8 +65,8 @@ Partial Public Class frmInvoiceDetail
         toolbar.Size = New Size(200, 30)
         pnInvNo.DropDownStyle = ComboBoxStyle.DropDown
         AddHandler pnInvNo.SelectedIndexChanged, New EventHandler(AddressOf OnCoverTypeChanged)
-        Dim Amount As Integer = pnInvNo.Items.Add(StringTable2.GetString(130789))
-        Dim NOI As Integer = pnInvNo.Items.Add(StringTable2.GetString(130822))
+        pnInvNo.Items.Add(StringTable2.GetString(130789))
+        pnInvNo.Items.Add(StringTable2.GetString(130822))
         ' The handler is already attached, so setting SelectedIndex here raises OnCoverTypeChanged
         ' and builds the cover page once during setup.
         pnInvNo.SelectedIndex = ResourceReader.ReadInt32(73184)
@@ -187,6 +187,6 @@ Partial Public Class frmInvoiceDetail
         ' ShowDialog blocks until the preview dialog closes.
         ' That dialog is the print margin window, which rebuilds this window's receipt preview.
         ReportContext.ActiveDocument.Instance = My.Forms.frmSetMargin
-        Dim result As DialogResult = ReportContext.ActiveDocument.Instance.ShowDialog()
+        ReportContext.ActiveDocument.Instance.ShowDialog()
     End Sub
 End Class

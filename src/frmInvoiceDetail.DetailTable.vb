@@ -42,7 +42,7 @@ Partial Public Class frmInvoiceDetail
                 Dim effRow As Object() = New Object(1) {}
                 effRow(0) = Support.DatabaseModule.Reader.Item(firstColumn)
                 effRow(1) = Support.DatabaseModule.Reader.Item(secondColumn)
-                Dim RRR As DataRow = _detailTable.Rows.Add(effRow)
+                _detailTable.Rows.Add(effRow)
             End If
             i = i + 1
         End While

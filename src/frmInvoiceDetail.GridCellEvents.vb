@@ -249,7 +249,7 @@ RecalculateTotals()
         Catch ex As Exception
             ' A conversion error lands here, and RecalculateTotals is skipped. Any cells written
             ' before the error keep their new values.
-            Dim ret As DialogResult = MessageBox.Show(ex.Message, Msg, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(ex.Message, Msg, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 

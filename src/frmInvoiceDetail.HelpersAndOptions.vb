@@ -144,7 +144,7 @@ Partial Public Class frmInvoiceDetail
         DatabaseModule.UserName = ""
         AppFlags.IsSelectionMode = True
         Dim frm As New frmEmployee
-        Dim result As DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
         If Len(DatabaseModule.UserName) > 0 Or Trim(DatabaseModule.UserName) <> "" Then
             LoadInvoice(DatabaseModule.UserName)

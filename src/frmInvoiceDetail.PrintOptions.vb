@@ -27,7 +27,7 @@ Partial Public Class frmInvoiceDetail
                 _addressTextBox.Text = dr(StringTable2.GetString(27406)).ToString()
             End While
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
         Finally
             If dr IsNot Nothing Then dr.Close()
             If DatabaseModule.Command IsNot Nothing Then DatabaseModule.Command.Dispose()
@@ -103,9 +103,9 @@ Partial Public Class frmInvoiceDetail
         ' Printing is skipped when the grid row count equals the configured value.
         If _dataGridView.RowCount = ConstantTable.ReadInt32(64488) Then Exit Sub
         Try
-            Dim result As DialogResult = ReportContext.ActiveDocument.frmSetMargin.ShowDialog()
+            ReportContext.ActiveDocument.frmSetMargin.ShowDialog()
         Catch ex As Exception
-            Dim errorResult As DialogResult = MessageBox.Show(ex.Message, StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(64492), MessageBoxButtons), CType(ConstantTable.ReadInt32(64496), MessageBoxIcon))
+            MessageBox.Show(ex.Message, StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(64492), MessageBoxButtons), CType(ConstantTable.ReadInt32(64496), MessageBoxIcon))
         End Try
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class frmInvoiceDetail
                 End Using
             End If
         Catch ex As Exception
-            Dim errorResult As DialogResult = MessageBox.Show(ex.Message, StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(64512), MessageBoxButtons), CType(ConstantTable.ReadInt32(64516), MessageBoxIcon))
+            MessageBox.Show(ex.Message, StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(64512), MessageBoxButtons), CType(ConstantTable.ReadInt32(64516), MessageBoxIcon))
         End Try
     End Sub
 End Class

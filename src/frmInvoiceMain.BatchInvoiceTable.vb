@@ -20,14 +20,14 @@ Partial Public Class frmInvoiceMain
         End If
 
         _invoiceTable = New DataTable()
-        Dim dcID As DataColumn = _invoiceTable.Columns.Add("", GetType(Integer))
-        Dim dcText1 As DataColumn = _invoiceTable.Columns.Add("", GetType(String))
-        Dim dcText2 As DataColumn = _invoiceTable.Columns.Add("", GetType(String))
-        Dim dcText3 As DataColumn = _invoiceTable.Columns.Add("", GetType(String))
-        Dim dcAmount1 As DataColumn = _invoiceTable.Columns.Add("", GetType(Double))
-        Dim dcAmount2 As DataColumn = _invoiceTable.Columns.Add("", GetType(Double))
-        Dim dcAmount3 As DataColumn = _invoiceTable.Columns.Add("", GetType(Double))
-        Dim dcDate As DataColumn = _invoiceTable.Columns.Add("", GetType(Date))
+        _invoiceTable.Columns.Add("", GetType(Integer))
+        _invoiceTable.Columns.Add("", GetType(String))
+        _invoiceTable.Columns.Add("", GetType(String))
+        _invoiceTable.Columns.Add("", GetType(String))
+        _invoiceTable.Columns.Add("", GetType(Double))
+        _invoiceTable.Columns.Add("", GetType(Double))
+        _invoiceTable.Columns.Add("", GetType(Double))
+        _invoiceTable.Columns.Add("", GetType(Date))
 
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDb.OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
@@ -36,7 +36,7 @@ Partial Public Class frmInvoiceMain
         recordCount = 0
         While DatabaseModule.Reader.Read()
             If DatabaseModule.Reader.HasRows Then
-                Dim drNew As DataRow = _invoiceTable.Rows.Add(New Object() { _
+                _invoiceTable.Rows.Add(New Object() { _
                     DatabaseModule.Reader(""), _
                     DatabaseModule.Reader(""), _
                     DatabaseModule.Reader(""), _
@@ -54,7 +54,7 @@ Partial Public Class frmInvoiceMain
         End Try
 
         txtSearch.Text = ""
-        Dim focused As Boolean = txtSearch.Focus()
+        txtSearch.Focus()
         lblRecordCount.Text = "" & CStr(recordCount) & ""
         lblInfo.Left = lblRecordCount.Left + lblRecordCount.Width + 5
         tlInvoiceList.OptionsBehavior.Editable = False

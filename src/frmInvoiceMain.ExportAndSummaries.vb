@@ -8,7 +8,7 @@ Partial Public Class frmInvoiceMain
     Inherits System.Windows.Forms.Form
 
     Private Sub ConfirmAndBuildGroupSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
-        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmDialog)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.ConfirmDialog)
         Dim groupItem, totalItem, extraItem As GridGroupSummaryItem
 
         ' The grid is loaded only when the database-initialized flag, taken as 1 or 0, differs
@@ -97,7 +97,7 @@ Partial Public Class frmInvoiceMain
             Catch ex As Exception
                 ' Any failure in the dialog, export or open is shown in a message box and does not
                 ' propagate.
-                Dim result As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
             EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77924) <> 0)
@@ -144,7 +144,7 @@ Partial Public Class frmInvoiceMain
             End If
 
             Catch ex As Exception
-                Dim result As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
             EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77948) <> 0)
@@ -152,7 +152,7 @@ Partial Public Class frmInvoiceMain
     End Sub
 
     Private Sub InitializeInvoiceSummaries(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchNumber.Click
-        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.SummaryDialog)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.SummaryDialog)
 
         If If(DatabaseModule.IsInitialized, 1, 0) <> ResourceReader.ReadInt32(77952) Then
             GridBinder.Invoke(gridInvMain, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(77956)), AppFlags.CurrentFlag))

@@ -38,7 +38,7 @@ Partial Public Class frmInvoiceMain
         ' other than Bound, the grid treats the column as unbound and does not fill it from the
         ' data source.
         col.UnboundType = CType(ResourceReader.ReadInt32(77120), DevExpress.Data.UnboundColumnType)
-        Dim colIndex As Integer = GridViewInvoice.Columns.IndexOf(col)
+        GridViewInvoice.Columns.IndexOf(col)
         ' Each visibility flag is read as an integer where any nonzero value means visible, so 0
         ' hides the column and 1 or -1 shows it.
         col.Visible = ResourceReader.ReadInt32(77124) <> 0

@@ -10,7 +10,7 @@ Partial Public Class frmInvoiceMain
     Private Sub barSendByFax_ItemClick(sender As Object, e As EventArgs) Handles btnSend.Click
         AppFlags.FAXFLAG = ResourceReader.ReadInt32(78448) <> 0
         DatabaseModule.UserName = ""
-        Dim result As DialogResult = ShowInvoicesReport(ReportContext.ActiveDocument.DocType)
+        ShowInvoicesReport(ReportContext.ActiveDocument.DocType)
         ' Only the Else branch loads the grid; when either condition holds, nothing is shown.
         If DoPreview(DatabaseModule.UserName, "", ResourceReader.ReadInt32(78452) <> 0) = ResourceReader.ReadInt32(78456) Or PFrm.getDefaultPrinter(DatabaseModule.UserName) Then
         Else
@@ -39,14 +39,14 @@ Partial Public Class frmInvoiceMain
                 .DisplayFormat = StringTable2.GetString(139318)
                 .ShowInGroupColumnFooter = InvCopiesGridView.Columns(StringTable2.GetString(17178))
             End With
-            Dim Cp As Integer = InvCopiesGridView.GroupSummary.Add(gs)
+            InvCopiesGridView.GroupSummary.Add(gs)
 
             gs1 = New GridGroupSummaryItem
             gs1.FieldName = StringTable2.GetString(18436)
             gs1.SummaryType = CType(ResourceReader.ReadInt32(78496), SummaryItemType)
             gs1.DisplayFormat = StringTable2.GetString(139318)
             gs1.ShowInGroupColumnFooter = InvCopiesGridView.Columns(StringTable2.GetString(18436))
-            Dim Cp1 As Integer = InvCopiesGridView.GroupSummary.Add(gs1)
+            InvCopiesGridView.GroupSummary.Add(gs1)
 
             gs2 = New GridGroupSummaryItem
             With gs2
@@ -55,7 +55,7 @@ Partial Public Class frmInvoiceMain
                 .DisplayFormat = StringTable2.GetString(139273)
                 .ShowInGroupColumnFooter = InvCopiesGridView.Columns(StringTable2.GetString(27700))
             End With
-            Dim Cp2 As Integer = InvCopiesGridView.GroupSummary.Add(gs2)
+            InvCopiesGridView.GroupSummary.Add(gs2)
         End If
     End Sub
 

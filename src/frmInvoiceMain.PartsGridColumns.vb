@@ -28,7 +28,7 @@ Partial Public Class frmInvoiceMain
         pcol = gvParts.Columns.AddField(StringTable2.GetString(27322))
         pcol.Caption = StringTable2.GetString(27322)
         pcol.UnboundType = CType(ResourceReader.ReadInt32(75628), UnboundColumnType)
-        Dim partsNoIndex As Integer = gvParts.Columns.IndexOf(pcol)
+        gvParts.Columns.IndexOf(pcol)
         pcol.Visible = ResourceReader.ReadInt32(75632) <> 0
 
         pcol = gvParts.Columns.AddField(StringTable2.GetString(17092))
@@ -59,7 +59,7 @@ Partial Public Class frmInvoiceMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75668), HorzAlignment)
             .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75672), HorzAlignment)
-            Dim priceIndex As Integer = gvParts.Columns.IndexOf(pcol)
+            gvParts.Columns.IndexOf(pcol)
             pcol.Visible = ResourceReader.ReadInt32(75676) <> 0
         End With
 
@@ -71,7 +71,7 @@ Partial Public Class frmInvoiceMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75688), HorzAlignment)
             .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(75692), HorzAlignment)
-            Dim discountIndex As Integer = gvParts.Columns.IndexOf(pcol)
+            gvParts.Columns.IndexOf(pcol)
             pcol.Visible = ResourceReader.ReadInt32(75696) <> 0
         End With
 

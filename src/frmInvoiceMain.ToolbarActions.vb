@@ -33,7 +33,7 @@ Partial Public Class frmInvoiceMain
 
       Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalInclTax), Support.StringTable2.GetString(31600))
 
-      Dim sumTotalInclTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
+      Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76400), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(18436))
 
       colTotalExclCurTax = Support.GridColumnFactory.Invoke()
 
@@ -43,7 +43,7 @@ Partial Public Class frmInvoiceMain
 
       Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotalExclCurTax), Support.StringTable2.GetString(31518))
 
-      Dim sumTotalExclCurTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
+      Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76408), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27700))
 
       Dim colNonCreditTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
@@ -55,7 +55,7 @@ Partial Public Class frmInvoiceMain
 
       Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
-      Dim sumNonCreditTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
+      Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76416), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
       End Sub
 
@@ -80,7 +80,7 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTotal), Support.StringTable2.GetString(31518))
 
-        Dim sumTotal As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
+        Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76432), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(27584))
 
         Dim colTax As DevExpress.XtraGrid.Columns.GridColumn
 
@@ -92,7 +92,7 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colNonCreditTax), Support.StringTable2.GetString(31559))
 
-        Dim sumNonCreditTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
+        Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76440), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(17092))
 
         Dim colCurTax As DevExpress.XtraGrid.Columns.GridColumn = Support.GridColumnFactory.Invoke()
 
@@ -102,7 +102,7 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colCurTax), Support.StringTable2.GetString(31518))
 
-        Dim sumCurTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
+        Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76448), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(32714))
 
         colTax = Support.GridColumnFactory.Invoke()
 
@@ -112,7 +112,7 @@ Partial Public Class frmInvoiceMain
 
         Support.SummaryDisplayFormatSetter.Invoke(Support.ColumnSummaryItemGetter.Invoke(colTax), Support.StringTable2.GetString(31518))
 
-        Dim sumTax As GridGroupSummaryItem = Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
+        Support.GroupSummaryItemCreator.Invoke(Support.GroupSummaryGetter.Invoke(GrdView), CType(Support.ResourceReader.ReadInt32(76456), DevExpress.Data.SummaryItemType), Support.StringTable2.GetString(134567))
 
     End Sub
 

@@ -23,7 +23,7 @@ Partial Public Class frmMain
 
             ' Other windows are already gone, so the login dialog shows alone. Settings are
             ' reloaded only after it closes, so they follow the user who logged in.
-            Dim loginResult As DialogResult = My.Forms.frmLogin.ShowDialog()
+            My.Forms.frmLogin.ShowDialog()
 
             Call DatabaseModule.LoadSettings()
             Call Me.InitializeBillForm()
@@ -106,7 +106,7 @@ Partial Public Class frmMain
     Private Sub OnHelpMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemHelp.Click
         ' The relative path is resolved against the current working directory. Process.Start
         ' throws if the file cannot be found.
-        Dim oProcess As Process = Process.Start("Help.chm")
+        Process.Start("Help.chm")
     End Sub
 
     Private Sub OnCustomerMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemCustomer.Click

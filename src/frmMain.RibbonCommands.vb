@@ -41,7 +41,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ConfirmPrint(sender As Object, e As EventArgs) Handles itemSetupPrint.Click
-        Dim result As DialogResult = frmSetMargin.ShowDialog
+        frmSetMargin.ShowDialog
 
     End Sub
 
@@ -83,7 +83,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ConfirmCancel(sender As Object, e As EventArgs) Handles itemCompanySetup.Click
-        Dim Result As DialogResult = frmCompanySetup.ShowDialog()
+        frmCompanySetup.ShowDialog()
     End Sub
 
 
@@ -125,7 +125,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ConfirmSave(sender As Object, e As EventArgs) Handles itemBackup.Click
-        Dim Result As DialogResult = frmBackupDB.ShowDialog()
+        frmBackupDB.ShowDialog()
     End Sub
 
     Private Sub OpenReceivedMain(sender As Object, e As EventArgs) Handles itemReceivedMain.Click
@@ -172,7 +172,7 @@ Partial Public Class frmMain
             ' ToList copies the list before disposing, because disposing removes forms from
             ' OpenForms while it is being read. Except keeps this main window open.
             FrmCLose.Except(ParameterArray).ToList.ForEach(Sub(OpenFrm) OpenFrm.Dispose())
-            Dim result1 As DialogResult = frmLocateDB.ShowDialog
+            frmLocateDB.ShowDialog
             ' The old connection is closed before a new one replaces it, so it is not left open.
             If DatabaseModule.Connection.State = ConnectionState.Open Then DatabaseModule.Connection.Close()
             DatabaseModule.Connection = DatabaseModule.OpenConnection(DatabaseModule.LabelText)
@@ -187,7 +187,7 @@ Partial Public Class frmMain
             Dim FrmCLose = From FRM As Form In My.Application.OpenForms
             Dim ParameterArray() As Form = {Me}
             FrmCLose.Except(ParameterArray).ToList.ForEach(Sub(OpenFrm) OpenFrm.Dispose())
-            Dim result1 As DialogResult = frmCompactDB.ShowDialog()
+            frmCompactDB.ShowDialog()
         End If
 
     End Sub

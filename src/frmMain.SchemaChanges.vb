@@ -31,7 +31,7 @@ Partial Public Class frmMain
     If Connection.State = ConnectionState.Closed Then
       Connection.Open()
     End If
-    Dim X As Integer = Command.ExecuteNonQuery()
+    Command.ExecuteNonQuery()
     Command.Dispose()
     Connection.Close()
   End Sub
@@ -42,7 +42,7 @@ Partial Public Class frmMain
     If Connection.State = ConnectionState.Closed Then
       Connection.Open()
     End If
-    Dim X As Integer = Command.ExecuteNonQuery()
+    Command.ExecuteNonQuery()
     Command.Dispose()
     Connection.Close()
   End Sub
@@ -57,7 +57,7 @@ Partial Public Class frmMain
     Adapter = New OleDb.OleDbDataAdapter(SqlText, Connection)
     ' Fill builds the columns from the query result even when it returns no rows, so only the
     ' column names decide the answer.
-    Dim Count As Integer = Adapter.Fill(Table)
+    Adapter.Fill(Table)
     intRet = Table.Columns.IndexOf(fldName)
     If intRet = -1 Then
       hasData = False
@@ -75,11 +75,11 @@ Partial Public Class frmMain
         Connection.Open()
       End If
       Command = New OleDb.OleDbCommand(sql, Connection)
-      Dim X As Integer = Command.ExecuteNonQuery()
+      Command.ExecuteNonQuery()
       Connection.Close()
     Catch exc2 As Exception
       ' The error is shown and swallowed; callers carry on as if the statement succeeded.
-      Dim result = MessageBox.Show(exc2.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+      MessageBox.Show(exc2.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
   Sub UpdateDataField(ByVal sql As String)
@@ -88,11 +88,11 @@ Partial Public Class frmMain
         Connection.Open()
       End If
       Command = New OleDb.OleDbCommand(sql, Connection)
-      Dim X As Integer = Command.ExecuteNonQuery()
+      Command.ExecuteNonQuery()
       Connection.Close()
     Catch exc2 As Exception
       ' As in AddField, a failure is only shown to the user, never rethrown.
-      Dim result = MessageBox.Show(exc2.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+      MessageBox.Show(exc2.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 

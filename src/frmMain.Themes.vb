@@ -7,11 +7,11 @@ Partial Public Class frmMain
     Private Sub OpenManual(sender As System.Object, e As System.EventArgs) Handles itemHelp.Click
         ' Process.Start with a bare string goes through the shell and may return Nothing when no
         ' new process is started.
-        Dim blah As Process = Process.Start(StringTable2.GetString(177776))
+        Process.Start(StringTable2.GetString(177776))
     End Sub
 
     Private Sub OpenSupportSite(sender As System.Object, e As System.EventArgs)
-        Dim blah As Process = Process.Start(StringTable2.GetString(177819))
+        Process.Start(StringTable2.GetString(177819))
     End Sub
 
     Private Sub LoadWindowSettings(sender As Object, e As System.EventArgs) Handles swToolBar.ValueChanged
@@ -29,14 +29,14 @@ Partial Public Class frmMain
     Private Sub SaveBooleanOption(ByVal x As Boolean)
         ' Both keys are set in memory before Save, so one write to the file holds both.
         _iniConfig.GetSection(StringTable2.GetString(3452)).GetKey(StringTable2.GetString(148568)).Value = CStr(x)
-        Dim bResult As Boolean = _iniConfig.SetKeyValue(StringTable2.GetString(3452), StringTable2.GetString(3467), DatabaseModule.LabelText)
+        _iniConfig.SetKeyValue(StringTable2.GetString(3452), StringTable2.GetString(3467), DatabaseModule.LabelText)
         _iniConfig.Save(_configFilePath)
     End Sub
 
     Private Sub SaveStyleOption(ByVal x As Byte)
         ' Uses the same key string that the style handlers pass to WriteSetting.
         _iniConfig.GetSection(StringTable2.GetString(3452)).GetKey(StringTable2.GetString(148589)).Value = CStr(x)
-        Dim bResult As Boolean = _iniConfig.SetKeyValue(StringTable2.GetString(3452), StringTable2.GetString(3467), DatabaseModule.LabelText)
+        _iniConfig.SetKeyValue(StringTable2.GetString(3452), StringTable2.GetString(3467), DatabaseModule.LabelText)
         _iniConfig.Save(_configFilePath)
     End Sub
 
@@ -127,11 +127,11 @@ Partial Public Class frmMain
     Private Sub CloseDialogHandler(sender As Object, e As System.EventArgs) Handles itemAbout.Click
         ' ShowDialog blocks until the dialog closes. A closed modal form is hidden, not disposed,
         ' so this default instance is reused on the next call.
-        Dim result As DialogResult = My.Forms.frmSampleForm.ShowDialog()
+        My.Forms.frmSampleForm.ShowDialog()
     End Sub
 
     Private Sub ConfirmDialogHandler(sender As Object, e As System.EventArgs)
-        Dim result As DialogResult = My.Forms.frmSampleForm.ShowDialog()
+        My.Forms.frmSampleForm.ShowDialog()
     End Sub
 
     Private Sub ShowQuotationWindow(sender As Object, e As System.EventArgs) Handles itemQuotation.Click
@@ -142,14 +142,14 @@ Partial Public Class frmMain
         Dim blnOpen As Boolean = Application.OpenForms.OfType(Of frmQuotationDetail)().Any()
         If blnOpen Then
             frmDetail = My.Forms.frmQuotationDetail
-            Dim blnFocused As Boolean = frmDetail.Focus()
+            frmDetail.Focus()
             frmDetail.Dock = CType(ResourceReader.ReadInt32(83112), DockStyle)
             frmDetail = QuotationDetailFormHolder.QuotationDetailForm
         Else
             blnOpen = Application.OpenForms.OfType(Of frmQuotationMain)().Any()
             If blnOpen Then
                 frmQuotation = My.Forms.frmQuotationMain
-                Dim blnFocused As Boolean = frmQuotation.Focus()
+                frmQuotation.Focus()
                 frmQuotation.Dock = CType(ResourceReader.ReadInt32(83116), DockStyle)
                 frmQuotation = QuotationMainFormHolder.QuotationMainForm
             Else

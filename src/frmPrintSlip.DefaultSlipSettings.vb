@@ -17,7 +17,7 @@ Partial Public Class frmPrintSlip
         DatabaseModule.SqlText = StringTable2.GetString(195474)
         DatabaseModule.Adapter = DataAdapterFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.DataSet = DataSetFactory.Invoke()
-        Dim rowCount As Integer = DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
+        DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
         ' The result of the connection check is no longer needed, so the variable is reused for
         ' the quiet-mode flag.
         condition = AppFlags.IsQuietMode

@@ -23,7 +23,7 @@ Partial Public Class frmPrintSlip
         Try
         ' Both branches read from this one DataSet. The query must therefore yield the tables
         ' selected by both the quiet and the standard index, even though only one branch runs.
-        Dim iFilled As Integer = DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
+        DataSetFiller.Invoke(DatabaseModule.Adapter, DatabaseModule.DataSet)
         ' From here bFlag means quiet mode, not the result of the connection check above.
         bFlag = AppFlags.IsQuietMode
         If bFlag Then

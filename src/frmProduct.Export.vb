@@ -38,7 +38,7 @@ Partial Public Class frmProduct
             ' The path is cleared only when no exception occurs; after a failure it stays set.
             _currentPicturePath = ""
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
         End Try
         ' The file name is returned even when the copy failed.
         Return strFilename
@@ -141,7 +141,7 @@ Partial Public Class frmProduct
                     End Using
                 End If
             Catch ex As Exception
-                Dim result = MessageBox.Show(ex.Message, CommonExceptionCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, CommonExceptionCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             bbtnCategory.Enabled = True
         End If
@@ -256,7 +256,7 @@ Partial Public Class frmProduct
         _currentPicturePath = ""
         _imageStream.Close()
         Me.ClearPicture(sender, e)
-        Dim blnFocus As Boolean = txtProductCode.Focus()
+        txtProductCode.Focus()
         bbtnDelete.Enabled = False
     End Sub
 #End Region

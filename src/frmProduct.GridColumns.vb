@@ -14,28 +14,28 @@ Partial Class frmProduct
         col = GridView2.Columns.AddVisible("EXP_Alert")
         col.Caption = "EXP_Alert"
         col.UnboundType = DevExpress.Data.UnboundColumnType.[Object]
-        Dim idx1 As Integer = GridView2.Columns.IndexOf(col)
+        GridView2.Columns.IndexOf(col)
         col.Visible = True
 
         col = GridView2.Columns.AddVisible("BOM")
         col.Name = "BOM"
         col.Caption = "Bill of Material"
         col.UnboundType = DevExpress.Data.UnboundColumnType.[Object]
-        Dim idx2 As Integer = GridView2.Columns.IndexOf(col)
+        GridView2.Columns.IndexOf(col)
         col.Visible = True
 
         col = GridView2.Columns.AddVisible("Item_LCK")
         col.Name = "Item_LCK"
         col.Caption = "Item Lock"
         col.UnboundType = DevExpress.Data.UnboundColumnType.[Object]
-        Dim idx3 As Integer = GridView2.Columns.IndexOf(col)
+        GridView2.Columns.IndexOf(col)
         col.Visible = True
 
         col = GridView2.Columns.AddVisible("Unit")
         col.Caption = "Unit"
         col.UnboundType = DevExpress.Data.UnboundColumnType.[Object]
         col.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Dim idx4 As Integer = GridView2.Columns.IndexOf(col)
+        GridView2.Columns.IndexOf(col)
         col.Visible = True
 
         col = GridView2.Columns.AddVisible("AdultDifference")
@@ -47,7 +47,7 @@ Partial Class frmProduct
             ' culture. This affects display only, not the stored value.
             .DisplayFormat.FormatString = "n2"
             .AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-            Dim idx5 As Integer = GridView2.Columns.IndexOf(col)
+            GridView2.Columns.IndexOf(col)
             col.Visible = True
         End With
 
@@ -61,7 +61,7 @@ Partial Class frmProduct
             .DisplayFormat.FormatString = "dd/MM/yyyy"
             .AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
             .AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-            Dim idx6 As Integer = GridView2.Columns.IndexOf(col)
+            GridView2.Columns.IndexOf(col)
             col.Visible = True
         End With
 
@@ -71,7 +71,7 @@ Partial Class frmProduct
         col.UnboundType = DevExpress.Data.UnboundColumnType.[Object]
         col.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         col.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Dim idx7 As Integer = GridView2.Columns.IndexOf(col)
+        GridView2.Columns.IndexOf(col)
         col.Visible = True
 
         col = GridView2.Columns.AddVisible("Delete")
@@ -80,7 +80,7 @@ Partial Class frmProduct
         col.UnboundType = DevExpress.Data.UnboundColumnType.[Object]
         col.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         col.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Dim idx8 As Integer = GridView2.Columns.IndexOf(col)
+        GridView2.Columns.IndexOf(col)
         col.Visible = True
 
         col = GridView2.Columns.AddVisible("ID")
@@ -90,7 +90,7 @@ Partial Class frmProduct
             .UnboundType = DevExpress.Data.UnboundColumnType.[Object]
             .AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         End With
-        Dim idx9 As Integer = GridView2.Columns.IndexOf(col)
+        GridView2.Columns.IndexOf(col)
         ' The ID column's visibility follows Chk_Frame only at the moment this runs, so toggling
         ' the box later has no effect until this is called again.
         If Chk_Frame.Checked Then

@@ -16,7 +16,7 @@ Partial Public Class frmProduct
         ' reload without a fresh confirmation.
         DatabaseModule.IsReaderOpen = False
 
-        Dim dlgRes As DialogResult = ReportContext.ActiveDocument.ObjDisplayMsg.ShowDialog()
+        ReportContext.ActiveDocument.ObjDisplayMsg.ShowDialog()
 
         If DatabaseModule.IsReaderOpen Then
             Dim strNewItem As String
@@ -40,7 +40,7 @@ Partial Public Class frmProduct
         DatabaseModule.Caption = strModuleCaption
         DatabaseModule.IsReaderOpen = False
 
-        Dim dlgRes As DialogResult = ReportContext.ActiveDocument.ObjDisplayMsg.ShowDialog()
+        ReportContext.ActiveDocument.ObjDisplayMsg.ShowDialog()
 
         If DatabaseModule.IsReaderOpen Then
             Dim strNewItem As String
@@ -184,7 +184,7 @@ Partial Public Class frmProduct
             ' Counts ProductName per brand group. A brand with 3 products shows 3 in its
             ' footer.
             objSummaryItem.SummaryType = SummaryItemType.Count
-            Dim intIndex As Integer = gvProductList.GroupSummary.Add(objSummaryItem)
+            gvProductList.GroupSummary.Add(objSummaryItem)
         End If
     End Sub
 

@@ -31,7 +31,7 @@ Partial Public Class frmProduct
             If CInt(DatabaseModule.Connection.State) = ResourceReader.ReadInt32(90564) Then DatabaseModule.Connection.Open()
             DatabaseModule.Adapter = New OleDb.OleDbDataAdapter(DatabaseModule.SqlText, DatabaseModule.Connection)
             dt = New DataTable()
-            Dim filledRows As Integer = DatabaseModule.Adapter.Fill(dt)
+            DatabaseModule.Adapter.Fill(dt)
             ' When the query returns no row, row is Nothing, so the id must exist in the table.
             row = dt.AsEnumerable().ElementAtOrDefault(ResourceReader.ReadInt32(90568))
             txtCode.Text = CStr(row(StringTable2.GetString(8985)))

@@ -26,7 +26,7 @@ Partial Public Class frmQuotationDetail
                 ' The shared tag is seeded before the dialog opens. Once the dialog returns, the
                 ' same tag is read as both the quantity and the unit.
                 If GRDSerieTag = True Then FrmInsertQuantityTag = "GRDTAG"
-                Dim Res As DialogResult = f_frmInsertQuantity(Me)
+                f_frmInsertQuantity(Me)
                 ' Val reads leading digits and gives 0 for text, so "12kg" counts as 12. Against
                 ' stock 10 that fails. The unit check ignores case.
                 If Val(FrmInsertQuantityTag) > SB1100.Cells(_SC100_Stock.colQty1_SC100) OrElse UCase(SB1100.Cells(_SC100_Stock.colUnit1_SC100)) <> UCase(FrmInsertQuantityTag) Then
@@ -47,7 +47,7 @@ Partial Public Class frmQuotationDetail
                 Dim Err As Boolean = False
                 FrmInsertQuantityPriceTag = ""
                 If GRDSerieTag = True Then FrmInsertQuantityPriceTag = "GRDTAG"
-                Dim Res As DialogResult = f_frmInsertQuantityPrice(Me)
+                f_frmInsertQuantityPrice(Me)
                 If Val(FrmInsertQuantityPriceTag) > SB1100.Cells(_SC100_Stock.colQty1_SC100) OrElse UCase(SB1100.Cells(_SC100_Stock.colUnit1_SC100)) <> UCase(FrmInsertQuantityPriceTag) Then
                     Err = True
                 Else
@@ -64,7 +64,7 @@ Partial Public Class frmQuotationDetail
             If ValidateRow(UQR) = True Then
                 Dim Err As Boolean = False
                 FrmInsertQuantityTag = ""
-                Dim Res As DialogResult = f_frmInsertQuantity(Me)
+                f_frmInsertQuantity(Me)
                 If Val(FrmInsertQuantityTag) > SB1100.Cells(_SC100_Stock.colQty1_SC100) OrElse UCase(SB1100.Cells(_SC100_Stock.colUnit1_SC100)) <> UCase(FrmInsertQuantityTag) Then
                     Err = True
                 Else

@@ -107,7 +107,7 @@ Partial Class frmQuotationDetail
         ' Reads _quotationTable just filled by the call above and lists the first field of each
         ' row; an empty table leaves the dropdown empty.
         For i As Integer = 0 To _quotationTable.Rows.Count - 1
-            Dim x As Integer = VATTypeColumn.Items.Add(CStr(_quotationTable.Rows(i).Item(0)))
+            VATTypeColumn.Items.Add(CStr(_quotationTable.Rows(i).Item(0)))
         Next
         VATTypeColumn.ReadOnly = gi_Editable = 0
         VATTypeColumn.MinimumWidth = 100

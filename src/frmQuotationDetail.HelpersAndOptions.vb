@@ -117,7 +117,7 @@ Partial Public Class frmQuotationDetail
         DatabaseModule.UserName = ""
         AppFlags.SelectMode = True
         Dim oItem As New frmEmployee
-        Dim x As DialogResult = oItem.ShowDialog
+        oItem.ShowDialog
         oItem.Dispose()
         If Val(DatabaseModule.UserName) > 0 Or (DatabaseModule.UserName = "" = True) Then
             LoadQuotationDetails(DatabaseModule.UserName)

@@ -9,7 +9,7 @@ Partial Public Class frmQuotationDetail
             ' Totals are recalculated only after the code detail is applied, so they include it.
             CalculateTotals()
         End If
-        Dim b As Boolean = Holder043.Invoke(pnlCodeLookup)
+        Holder043.Invoke(pnlCodeLookup)
     End Sub
 
     Private Sub RefreshControlStates(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSelection.CheckedChanged
@@ -27,7 +27,7 @@ Partial Public Class frmQuotationDetail
             SlotHolder075.Invoke(txtSelection, "")
             EnabledFlagSetter.Invoke(txtSelection, ResourceReader.ReadInt32(100832) <> 0)
         End If
-        Dim b As Boolean = Holder043.Invoke(txtSelection)
+        Holder043.Invoke(txtSelection)
     End Sub
 
     Private Sub SelectCustomer(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchCustomer.Click
@@ -36,13 +36,13 @@ Partial Public Class frmQuotationDetail
         DatabaseModule.UserName = ""
         AppFlags.IsAddRequest = ResourceReader.ReadInt32(100836) <> 0
         Dim m_frmCustomer As frmCustomer = CustomerWindowFactory.Invoke()
-        Dim result As DialogResult = ModalDialogShower.Invoke(m_frmCustomer)
+        ModalDialogShower.Invoke(m_frmCustomer)
         If (EmptyStringCheck.Run(DatabaseModule.UserName) > ResourceReader.ReadInt32(100840)) Or (If(SlotHolder106.Run(SelfHolder042.Run(DatabaseModule.UserName), "", ResourceReader.ReadInt32(100844) <> 0) = ResourceReader.ReadInt32(100848), 1, 0) = ResourceReader.ReadInt32(100852)) Then
             PopulateQuotationDetail(DatabaseModule.UserName)
         End If
         ' Cleared again so the choice does not carry over to later readers of the shared field.
         DatabaseModule.UserName = ""
 
-        Dim b As Boolean = Holder043.Invoke(m_frmAutoComplete)
+        Holder043.Invoke(m_frmAutoComplete)
     End Sub
 End Class

@@ -194,7 +194,7 @@ Partial Public Class frmQuotationDetail
             ' The exception is handled here and not rethrown; fields already written from earlier
             ' rows, or earlier in the current row, keep their values.
             ProjectErrorSetter.Invoke(exp)
-            Dim dlgResult As DialogResult = MessageShower.Invoke(ExceptionMessageReader.Invoke(exp))
+            MessageShower.Invoke(ExceptionMessageReader.Invoke(exp))
             ErrorClearer.Invoke()
         Finally
             If oData IsNot Nothing Then

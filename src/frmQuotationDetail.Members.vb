@@ -250,7 +250,7 @@ Partial Public Class frmQuotationDetail
     ''' Moves the focus to the next control in tab order.
     ''' </summary>
     Private Sub SetNextControlFocus(ByVal sender As Object)
-        Dim b As Boolean = Me.SelectNextControl(CType(sender, Control), True, True, True, True)
+        Me.SelectNextControl(CType(sender, Control), True, True, True, True)
     End Sub
 
     ''' <summary>

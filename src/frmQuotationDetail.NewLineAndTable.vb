@@ -21,8 +21,8 @@ Partial Public Class frmQuotationDetail
 
         ' The key column is typed Integer, so a key value that cannot convert to Integer makes
         ' rows.Add fail.
-        Dim keyColumn As DataColumn = _quotationTable.Columns.Add(keyColumnName, GetType(Integer))
-        Dim valueColumn As DataColumn = _quotationTable.Columns.Add(valueColumnName, GetType(String))
+        _quotationTable.Columns.Add(keyColumnName, GetType(Integer))
+        _quotationTable.Columns.Add(valueColumnName, GetType(String))
         Dim values() As Object
 
         If CInt(DatabaseModule.Connection.State) = ResourceReader.ReadInt32(99992) Then
@@ -43,7 +43,7 @@ Partial Public Class frmQuotationDetail
                 values(ResourceReader.ReadInt32(100004)) = DatabaseModule.Reader(keyColumnName)
                 values(ResourceReader.ReadInt32(100008)) = DatabaseModule.Reader(valueColumnName)
 
-                Dim row As DataRow = rows.Add(values)
+                rows.Add(values)
             End If
 
             rowCount += ResourceReader.ReadInt32(100012)
@@ -71,7 +71,7 @@ Partial Public Class frmQuotationDetail
                 End If
             End If
 
-            Dim newRowIndex As Integer = dgvQuotationItems.Rows.Add()
+            dgvQuotationItems.Rows.Add()
             ' Each cell is located by counting back from Rows.Count rather than by newRowIndex.
             dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100040)).Cells(ResourceReader.ReadInt32(100044)).Value = StringTable2.GetString(124548)
             dgvQuotationItems.Rows(dgvQuotationItems.Rows.Count - ResourceReader.ReadInt32(100048)).Cells(ResourceReader.ReadInt32(100052)).Value = ResourceReader.ReadDouble(100056)

@@ -91,15 +91,15 @@ Partial Public Class frmQuotationDetail
         AppFlags.IsProductSelection = True
         AppFlags.IsQuotationMode = True
         Dim prdform As New frmProduct
-        Dim res As DialogResult = prdform.ShowDialog()
+        prdform.ShowDialog()
         ' UserName is cleared before the modal dialog, so only a value set while the dialog was
         ' open leads to a save.
         If Len(DatabaseModule.UserName) > 1 Or (Trim(DatabaseModule.UserName) = "") = False Then
-            Dim Result As Boolean = SaveQuotationDetail(DatabaseModule.UserName)
+            SaveQuotationDetail(DatabaseModule.UserName)
         End If
         AppFlags.IsProductSelection = False
         DatabaseModule.UserName = ""
-        Dim focusResult As Boolean = cmbTo.Focus()
+        cmbTo.Focus()
     End Sub
 
     Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

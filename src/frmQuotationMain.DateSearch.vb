@@ -9,14 +9,14 @@ Partial Public Class frmQuotationMain
         Dim rowCounter, recordCount As Long
         DatabaseModule.SqlText = "" & CStr(RecordStore.Defaults.Setting) & "" & FormatMyDate(dtpFrom.Value) & "" & FormatMyDate(dtpTo.Value) & ""
         _quotationTable = New DataTable()
-        Dim idColumn As DataColumn = _quotationTable.Columns.Add("", GetType(Integer))
-        Dim numberColumn As DataColumn = _quotationTable.Columns.Add("", GetType(Integer))
-        Dim customerColumn As DataColumn = _quotationTable.Columns.Add("", GetType(String))
-        Dim descriptionColumn As DataColumn = _quotationTable.Columns.Add("", GetType(String))
-        Dim dateColumn As DataColumn = _quotationTable.Columns.Add("", GetType(Date))
-        Dim validUntilColumn As DataColumn = _quotationTable.Columns.Add("", GetType(Date))
-        Dim statusColumn As DataColumn = _quotationTable.Columns.Add("", GetType(String))
-        Dim totalColumn As DataColumn = _quotationTable.Columns.Add("", GetType(Double))
+        _quotationTable.Columns.Add("", GetType(Integer))
+        _quotationTable.Columns.Add("", GetType(Integer))
+        _quotationTable.Columns.Add("", GetType(String))
+        _quotationTable.Columns.Add("", GetType(String))
+        _quotationTable.Columns.Add("", GetType(Date))
+        _quotationTable.Columns.Add("", GetType(Date))
+        _quotationTable.Columns.Add("", GetType(String))
+        _quotationTable.Columns.Add("", GetType(Double))
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
         DatabaseModule.Command = New OleDbCommand(DatabaseModule.SqlText, DatabaseModule.Connection)
         DatabaseModule.Reader = DatabaseModule.Command.ExecuteReader()
@@ -26,7 +26,7 @@ Partial Public Class frmQuotationMain
             If DatabaseModule.Reader.HasRows Then
                 ' Values are added by position, so their order must match the column order set up
                 ' above.
-                Dim newRow As DataRow = _quotationTable.Rows.Add(DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""))
+                _quotationTable.Rows.Add(DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""), DatabaseModule.Reader(""))
             End If
             rowCounter = rowCounter + 1
         End While

@@ -38,7 +38,7 @@ Partial Public Class frmQuotationMain
                 ' The second statement runs only when the first one succeeds.
                 If _database.ExecuteQuery(strSql) = True Then
                     strSql = StringTable2.GetString(219809) & nQuotationId
-                    Dim bDeleted As Boolean = _database.ExecuteQuery(strSql)
+                    _database.ExecuteQuery(strSql)
                 End If
                 gvOrderView.DeleteRow(nRowHandle)
                 lblRecordCount.Text = StringTable2.GetString(29531) & QuotationGridView.RowCount & StringTable2.GetString(29550)

@@ -23,7 +23,7 @@ Partial Public Class frmQuotationMain
         col = Me.GridViewQuotationLines.Columns.AddField(StringTable2.GetString(205762))
         col.Caption = StringTable2.GetString(205762)
         col.UnboundType = CType(ResourceReader.ReadInt32(105948), DevExpress.Data.UnboundColumnType)
-        Dim firstIndex As Integer = Me.GridViewQuotationLines.Columns.IndexOf(col)
+        Me.GridViewQuotationLines.Columns.IndexOf(col)
         ' Visible is set last in each block. When columns are made visible one after another,
         ' each one is placed after those already shown, so reordering these blocks changes the
         ' on-screen column order.
@@ -58,7 +58,7 @@ Partial Public Class frmQuotationMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(105988), DevExpress.Utils.HorzAlignment)
             .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(105992), DevExpress.Utils.HorzAlignment)
-            Dim fifthIndex As Integer = Me.GridViewQuotationLines.Columns.IndexOf(col)
+            Me.GridViewQuotationLines.Columns.IndexOf(col)
             col.Visible = ResourceReader.ReadInt32(105996) <> 0
         End With
 
@@ -70,7 +70,7 @@ Partial Public Class frmQuotationMain
             .DisplayFormat.FormatString = StringTable2.GetString(27653)
             .AppearanceCell.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(106008), DevExpress.Utils.HorzAlignment)
             .AppearanceHeader.TextOptions.HAlignment = CType(ResourceReader.ReadInt32(106012), DevExpress.Utils.HorzAlignment)
-            Dim sixthIndex As Integer = Me.GridViewQuotationLines.Columns.IndexOf(col)
+            Me.GridViewQuotationLines.Columns.IndexOf(col)
             col.Visible = ResourceReader.ReadInt32(106016) <> 0
         End With
 

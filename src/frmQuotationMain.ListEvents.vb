@@ -31,7 +31,7 @@ Partial Public Class frmQuotationMain
         Catch ex As Exception
             ' The exception text is joined to a fixed message and shown to the user. The handler
             ' does not rethrow, so the event ends normally.
-            Dim result As System.Windows.Forms.DialogResult = MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
+            MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
         End Try
     End Sub
 
@@ -64,7 +64,7 @@ Partial Public Class frmQuotationMain
             DatabaseModule.IsDataLoaded = ConstantTable.ReadInt32(106620) <> 0
             DatabaseModule.IsRowChanged = ConstantTable.ReadInt32(106624) <> 0
             AppFlags.IsLoading = ConstantTable.ReadInt32(106628) <> 0
-            Dim result As System.Windows.Forms.DialogResult = MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
+            MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106584), MessageBoxButtons), CType(ConstantTable.ReadInt32(106588), MessageBoxIcon))
         End Try
     End Sub
 
@@ -86,7 +86,7 @@ Partial Public Class frmQuotationMain
                     WindowRefresher.Invoke(Me)
                 End If
             Catch ex As Exception
-                Dim result As System.Windows.Forms.DialogResult = MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106684), MessageBoxButtons), CType(ConstantTable.ReadInt32(106688), MessageBoxIcon))
+                MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106684), MessageBoxButtons), CType(ConstantTable.ReadInt32(106688), MessageBoxIcon))
             End Try
         End If
     End Sub
@@ -112,7 +112,7 @@ Partial Public Class frmQuotationMain
 
     Private Sub OnConfigureGroupSummary(sender As Object, e As EventArgs) Handles btnItemGroupDateQuotation.Click
         ReportContext.ActiveDocument.Instance = My.Forms.frmCalendar
-        Dim result As System.Windows.Forms.DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         Dim summaryItem As GridGroupSummaryItem
         Dim footerItem As GridGroupSummaryItem
         If If(DatabaseModule.IsInitialized, 1, 0) = ConstantTable.ReadInt32(106720) Then Exit Sub
@@ -137,7 +137,7 @@ Partial Public Class frmQuotationMain
         SummaryFieldNameSetter.Invoke(summaryItem, StringTable2.GetString(121719))
         SummaryTypeSetter.Invoke(summaryItem, CType(ConstantTable.ReadInt32(106752), SummaryItemType))
         SummaryDisplayFormatSetter.Invoke(summaryItem, StringTable2.GetString(31885))
-        Dim firstIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(resultGridView), summaryItem)
+        GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(resultGridView), summaryItem)
         footerItem = GroupSummaryItemFactory.Invoke()
         SummaryFieldNameSetter.Invoke(footerItem, StringTable2.GetString(27584))
         SummaryTypeSetter.Invoke(footerItem, CType(ConstantTable.ReadInt32(106756), SummaryItemType))
@@ -145,7 +145,7 @@ Partial Public Class frmQuotationMain
         ' The second item is linked to the column looked up by the same name its field was given
         ' above.
         GroupFooterColumnSetter.Invoke(footerItem, CypressHolder.Invoke(UnitHolder.Invoke(resultGridView), StringTable2.GetString(27584)))
-        Dim secondIndex As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(resultGridView), footerItem)
+        GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(resultGridView), footerItem)
     End Sub
 
 End Class

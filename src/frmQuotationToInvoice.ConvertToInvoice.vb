@@ -35,13 +35,13 @@ Partial Public Class frmQuotationToInvoice
     Private Sub OpenInvoiceDetail()
         If Application.OpenForms.OfType(Of frmInvoiceDetail).Any Then
             Dim frmOpen As frmInvoiceDetail = My.Forms.frmInvoiceDetail
-            Dim _Response As DialogResult = MessageBox.Show(StringTable2.GetString(38666), "", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            MessageBox.Show(StringTable2.GetString(38666), "", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             frmOpen.ControlBox = False
             frmOpen = Nothing
         Else
             ' ShowDialog blocks here, so the detail form is created only after the wait dialog
             ' closes.
-            Dim _Result As DialogResult = My.Forms.frmProgressUpdate.ShowDialog()
+            My.Forms.frmProgressUpdate.ShowDialog()
             Application.DoEvents()
             Dim frmNew As frmInvoiceDetail = My.Forms.frmInvoiceDetail
             frmNew.MdiParent = My.Forms.frmMain

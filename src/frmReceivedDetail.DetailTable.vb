@@ -14,8 +14,8 @@ Partial Public Class frmReceivedDetail
         _itemTable = New DataTable
         ' These column names are also the field names read from each row, so the query must return
         ' both fields.
-        Dim col1 As DataColumn = _itemTable.Columns.Add(FieldsNameCrp, GetType(System.Int32))
-        Dim col2 As DataColumn = _itemTable.Columns.Add(FieldsCaptionCrp, GetType(System.String))
+        _itemTable.Columns.Add(FieldsNameCrp, GetType(System.Int32))
+        _itemTable.Columns.Add(FieldsCaptionCrp, GetType(System.String))
         ' The shared connection is opened only when closed, and this method never closes it, so it
         ' stays open for later callers.
         If DatabaseModule.Connection.State = ConnectionState.Closed Then DatabaseModule.Connection.Open()
@@ -28,7 +28,7 @@ Partial Public Class frmReceivedDetail
                 Dim Row As Object() = New Object(1) {}
                 Row(0) = DatabaseModule.Reader(FieldsNameCrp)
                 Row(1) = DatabaseModule.Reader(FieldsCaptionCrp)
-                Dim rowNew As DataRow = _itemTable.Rows.Add(Row)
+                _itemTable.Rows.Add(Row)
             End If
             i = i + 1
         End While

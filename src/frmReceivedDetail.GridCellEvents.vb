@@ -54,7 +54,7 @@ Partial Public Class frmReceivedDetail
         Catch ex As Exception
             ' Cells written before an error keep their new values, and the totals are not
             ' recomputed.
-            Dim result As DialogResult = MessageBox.Show(ex.Message, StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message, StringTable2.GetString(3688), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -69,12 +69,12 @@ Partial Public Class frmReceivedDetail
 
             Case 10
                 ProcessEntry(dgDetail.Columns(e.ColumnIndex).Name)
-                Dim ss As Boolean = dgLot.Focus()
+                dgLot.Focus()
 
             Case 16
                 DatabaseModule.Caption = StringTable2.GetString(237274)
                 Support.ReportContext.ActiveDocument.MessageForm = My.Forms.frmManageDetail
-                Dim result As DialogResult = Support.ModalDialogShower.Invoke(Support.ReportContext.ActiveDocument.MessageForm)
+                Support.ModalDialogShower.Invoke(Support.ReportContext.ActiveDocument.MessageForm)
 
         End Select
     End Sub

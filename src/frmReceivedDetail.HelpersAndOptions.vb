@@ -136,7 +136,7 @@ Partial Public Class frmReceivedDetail
         ' The mode flag must be set before the form is created.
         AppFlags.SelectMode = ResourceReader.ReadInt32(119820) <> 0
         Dim frmListAllContacs As frmEmployee = EmployeeFormFactory.Apply()
-        Dim r As DialogResult = ModalDialogShower.Invoke(frmListAllContacs)
+        ModalDialogShower.Invoke(frmListAllContacs)
         If EmptyStringCheck.Apply(DatabaseModule.UserName) > ResourceReader.ReadInt32(119824) Or If(SlotHolder106.Apply(SelfHolder042.Apply(DatabaseModule.UserName), "", ResourceReader.ReadInt32(119828) <> 0) = ResourceReader.ReadInt32(119832), 1, 0) = ResourceReader.ReadInt32(119836) Then
             ' The selection is applied only if one of the two checks on the returned name passes.
             LoadReceivedDetail2(DatabaseModule.UserName)

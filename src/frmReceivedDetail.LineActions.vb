@@ -16,7 +16,7 @@ Partial Public Class frmReceivedDetail
                     Exit Sub
                 End If
             End If
-            Dim newRowIndex As Integer = EmptyGridRowAdder.Invoke(Holder41.Invoke(dgvReceive))
+            EmptyGridRowAdder.Invoke(Holder41.Invoke(dgvReceive))
             ' Each write targets a row found from the grid's current count minus an offset, so the
             ' new row must be added first or the defaults land on an existing line.
             CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceive), GridRowCountReader.Invoke(Holder41.Invoke(dgvReceive)) - ResourceReader.ReadInt32(118076))), ResourceReader.ReadInt32(118080)), ResourceReader.ReadInt32(118084) <> 0)
@@ -42,7 +42,7 @@ Partial Public Class frmReceivedDetail
             CalculateReceivedTotals()
         End If
         ' Focus returns to the entry box whether or not anything was removed.
-        Dim focused As Boolean = Holder043.Invoke(txtReceivedEntry)
+        Holder043.Invoke(txtReceivedEntry)
     End Sub
     Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkShowDetail.CheckedChanged
         If BoolConverter.Invoke(chkDetail) Then
@@ -53,6 +53,6 @@ Partial Public Class frmReceivedDetail
             SlotHolder075.Invoke(txtDetail, "")
             EnabledFlagSetter.Invoke(txtDetail, ResourceReader.ReadInt32(118212) <> 0)
         End If
-        Dim focused As Boolean = Holder043.Invoke(txtDetail)
+        Holder043.Invoke(txtDetail)
     End Sub
 End Class

@@ -25,7 +25,7 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub OnConfirmDialogClosed(sender As Object, e As EventArgs)
-        Dim _response As DialogResult = ReportContext.ActiveDocument.ConfirmDialog.ShowDialog()
+        ReportContext.ActiveDocument.ConfirmDialog.ShowDialog()
     End Sub
 
     Private Sub ShowReceivedSummary(sender As Object, e As EventArgs) Handles dtpDateInvoice.ValueChanged
@@ -135,7 +135,7 @@ Partial Public Class frmReceivedDetail
         DatabaseModule.UserName = ""
         AppFlags.sFirstEntry = True
         Dim objSup As New frmSupplier
-        Dim _response As DialogResult = objSup.ShowDialog()
+        objSup.ShowDialog()
         objSup.Dispose()
         ' Len already passes any non-empty value, so a whitespace-only name still loads details.
         ' The second test adds no further case.
@@ -144,6 +144,6 @@ Partial Public Class frmReceivedDetail
         End If
         ' Cleared again so this pick does not carry over into the next reader of UserName.
         DatabaseModule.UserName = ""
-        Dim _focused As Boolean = txtSupplierName.Focus()
+        txtSupplierName.Focus()
     End Sub
 End Class

@@ -11,7 +11,7 @@ Partial Public Class frmReceivedDetail
         Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedNo), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or NothingChecker.Execute(Holder045.Invoke(txtReceivedNo)) Or TextLengthReader.Invoke(Holder045.Invoke(txtReceivedNo)) = ResourceReader.ReadInt32(120108)
         If isInvalid Then
 
-            Dim answer As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
+            MessageBoxPrompter.Invoke(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
 
             ControlTabSelector.Invoke(lblStatus, lblNotSaved)
         Else
@@ -20,8 +20,8 @@ Partial Public Class frmReceivedDetail
             isInvalid = RowCountReader.GetLimit(dgvReceivedItems) = ResourceReader.ReadInt32(120120)
             If isInvalid Then
 
-                Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(120124), MessageBoxButtons), CType(ResourceReader.ReadInt32(120128), MessageBoxIcon))
-                Dim focused As Boolean = Holder043.Invoke(txtItemSearch)
+                MessageBoxPrompter.Invoke(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(120124), MessageBoxButtons), CType(ResourceReader.ReadInt32(120128), MessageBoxIcon))
+                Holder043.Invoke(txtItemSearch)
 
             Else
                 ControlTabSelector.Invoke(lblStatus, lblSaved)
@@ -37,7 +37,7 @@ Partial Public Class frmReceivedDetail
     Private Sub OnLoadComboData(sender As Object, e As EventArgs) Handles cmbGodown.DoubleClick
         DatabaseModule.Caption = StringTable2.GetString(24949)
         ReportContext.ActiveDocument.Instance = My.Forms.frmManageDetail
-        Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.Instance)
         ' If the reader is not open after ModalDialogShower runs, nothing is loaded and the combo is
         ' left as it was.
         If DatabaseModule.IsReaderOpen Then
@@ -175,7 +175,7 @@ Partial Public Class frmReceivedDetail
             LoadAutoCompleteItems(items)
             AutoCompleteSourceSetter.Invoke(txtItemSearch, items)
         End If
-        Dim focused As Boolean = Holder043.Invoke(txtItemSearch)
+        Holder043.Invoke(txtItemSearch)
     End Sub
 
 #End Region

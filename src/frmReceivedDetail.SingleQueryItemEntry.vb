@@ -69,7 +69,7 @@ Partial Public Class frmReceivedDetail
                 Dim B As DataGridViewRowCollection = grid_tech.Rows
                 ReDim DRR(ResourceReader.ReadInt32(117504) - 1)
                 DRR(ResourceReader.ReadInt32(117508)) = _NewRow
-                Dim _Index As Integer = B.Add(DRR)
+                B.Add(DRR)
                 grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117512)).Value = DatabaseModule.Reader(StringTable2.GetString(8966))
                 grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117516)).Value = DatabaseModule.Reader(StringTable2.GetString(8985))
                 grid_tech.Rows(CInt(_NewRow)).Cells(ResourceReader.ReadInt32(117520)).Value = DatabaseModule.Reader(StringTable2.GetString(9004))

@@ -85,14 +85,14 @@ Partial Public Class frmReceivedDetail
         Support.AppFlags.IsProductLookup = Support.ResourceReader.ReadInt32(117752) <> 0
         Support.AppFlags.IsMultiSelect = Support.ResourceReader.ReadInt32(117756) <> 0
         Dim frm As New frmProduct
-        Dim result As DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         If Len(Support.DatabaseModule.UserName) > Support.ResourceReader.ReadInt32(117760) Or (Trim(Support.DatabaseModule.UserName) = "") = (Support.ResourceReader.ReadInt32(117772) <> 0) Then
-            Dim blnLoaded As Boolean = LoadReceivedDetail(Support.DatabaseModule.UserName)
+            LoadReceivedDetail(Support.DatabaseModule.UserName)
         End If
         ' The lookup flag is set again after the dialog, whatever result it returned.
         Support.AppFlags.IsProductLookup = Support.ResourceReader.ReadInt32(117776) <> 0
         Support.DatabaseModule.UserName = ""
-        Dim blnFocused As Boolean = Me.txtProductCode.Focus()
+        Me.txtProductCode.Focus()
     End Sub
 
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

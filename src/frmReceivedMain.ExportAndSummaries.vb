@@ -8,7 +8,7 @@ Partial Public Class frmReceivedMain
     ''' changed when the database check matches its stored value.
     ''' </summary>
     Private Sub BuildGridSummaryOnConfirm(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyFilterBtn.Click
-        Dim confirmResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.RebuildPrompt)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.RebuildPrompt)
         Dim summary1, summary2, summary3 As DevExpress.XtraGrid.GridGroupSummaryItem
         ' The initialized flag becomes 1 or 0 so it can be compared with a stored integer. When
         ' they are equal, the whole rebuild is skipped.
@@ -38,7 +38,7 @@ Partial Public Class frmReceivedMain
             ' to the view's summary collection.
             summary1 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(summary1, StringTable2.GetString(235996))
-            Dim summaryIndex1 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary1)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary1)
             GroupFooterModeSetter.Invoke(ProtectedSelfHolder123.Invoke(Me.gvDetails), CType(ResourceReader.ReadInt32(124380), DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode))
 
             summary2 = GroupSummaryItemFactory.Invoke()
@@ -47,14 +47,14 @@ Partial Public Class frmReceivedMain
             SummaryDisplayFormatSetter.Invoke(summary2, StringTable2.GetString(139273))
             ' Attaches the summary to the grid column that has the same field name.
             GroupFooterColumnSetter.Invoke(summary2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(137844)))
-            Dim summaryIndex2 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary2)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary2)
 
             summary3 = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(summary3, StringTable2.GetString(18436))
             SummaryTypeSetter.Invoke(summary3, CType(ResourceReader.ReadInt32(124388), DevExpress.Data.SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(summary3, StringTable2.GetString(139318))
             GroupFooterColumnSetter.Invoke(summary3, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(18436)))
-            Dim summaryIndex3 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary3)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), summary3)
         End If
     End Sub
 
@@ -96,7 +96,7 @@ Partial Public Class frmReceivedMain
             Catch ex As Exception
                 ' Failures from the dialog, the export or the opening step all end up here and are
                 ' reported with the exception text.
-                Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             ' This call is outside the Try, so it runs whether the export succeeded or threw.
             EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124432) <> 0)
@@ -134,14 +134,14 @@ Partial Public Class frmReceivedMain
                 End Using
             End If
             Catch ex As Exception
-                Dim errorResult As DialogResult = MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124456) <> 0)
         End If
     End Sub
 
     Private Sub AddReceivedGroupSummaries(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyFilterItem.Click
-        Dim confirmResult As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.SummaryPrompt)
+        ModalDialogShower.Invoke(ReportContext.ActiveDocument.SummaryPrompt)
         ' Uses the same 1/0 comparison as BuildGridSummaryOnConfirm. This table is built with
         ' AppFlags.CurrentMode as well.
         If Not (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(124460)) Then
@@ -159,14 +159,14 @@ Partial Public Class frmReceivedMain
             SummaryFieldNameSetter.Invoke(gridsum1, StringTable2.GetString(235996))
             SummaryTypeSetter.Invoke(gridsum1, CType(ResourceReader.ReadInt32(124476), DevExpress.Data.SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(gridsum1, StringTable2.GetString(31885))
-            Dim summaryIndex1 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), gridsum1)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), gridsum1)
 
             Dim gridsum2 As DevExpress.XtraGrid.GridGroupSummaryItem = GroupSummaryItemFactory.Invoke()
             SummaryFieldNameSetter.Invoke(gridsum2, StringTable2.GetString(27584))
             SummaryTypeSetter.Invoke(gridsum2, CType(ResourceReader.ReadInt32(124480), DevExpress.Data.SummaryItemType))
             SummaryDisplayFormatSetter.Invoke(gridsum2, StringTable2.GetString(31930))
             GroupFooterColumnSetter.Invoke(gridsum2, CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(27584)))
-            Dim summaryIndex2 As Integer = GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), gridsum2)
+            GroupSummaryItemAdder.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails), gridsum2)
         End If
     End Sub
 

@@ -44,18 +44,18 @@ Partial Public Class frmReceivedMain
         ' column on only one side breaks the lookup for that field.
         _receivedTable = DataTableFactory.Invoke()
 
-        Dim column01 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
-        Dim column02 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27341), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
-        Dim column03 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        Dim column04 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), TypeFromHandleResolver.Call(DateTimeRef.GetDateTimeTypeHandle()))
-        Dim column05 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(232424), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        Dim column06 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(8985), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        Dim column07 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9004), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        Dim column08 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9027), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column09 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(18436), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column10 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32664), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column11 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32714), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
-        Dim column12 As DataColumn = DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(137844), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27341), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), TypeFromHandleResolver.Call(DateTimeRef.GetDateTimeTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(232424), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(8985), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9004), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9027), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(18436), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32664), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32714), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(137844), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
 
         ' The positions written into values have to follow the order in which the columns are
         ' added above. The row is added by position, not by name.
@@ -87,7 +87,7 @@ Partial Public Class frmReceivedMain
                 values(ResourceReader.ReadInt32(124316)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(32664))
                 values(ResourceReader.ReadInt32(124320)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(32714))
                 values(ResourceReader.ReadInt32(124324)) = Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(137844))
-                Dim newRow As DataRow = DataRowAdder.Invoke(rows, values)
+                DataRowAdder.Invoke(rows, values)
             End If
             rowCount = rowCount + ResourceReader.ReadInt32(124328)
         End While
@@ -100,7 +100,7 @@ Partial Public Class frmReceivedMain
         ' The search text is cleared so that no earlier filter text stays in the box over the
         ' freshly loaded rows.
         SlotHolder075.Invoke(txtSearch, "")
-        Dim result As Boolean = Holder043.Invoke(txtSearch)
+        Holder043.Invoke(txtSearch)
         ControlTextWriter.Invoke(lblRowCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
         ' picRowCount is placed from two values of lblRowCount plus a stored offset. It has to be
         ' set after the label text, so that it follows the label's new size.

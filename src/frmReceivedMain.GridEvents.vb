@@ -35,7 +35,7 @@ Partial Public Class frmReceivedMain
                 End If
             End If
         Catch ex As Exception
-            Dim Result As DialogResult = XtraMessageBox.Show(_UnExpectedError & " " & ex.Message, _Key, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            XtraMessageBox.Show(_UnExpectedError & " " & ex.Message, _Key, MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Closes any wait dialog left open by the step that failed.
             DevExpress.Utils.WaitDialogForm.CloseForm()
         End Try

@@ -18,7 +18,7 @@ Partial Class frmReceivedMain
         ' The integer read from resources is cast straight to the enum, so it must be a defined
         ' member or the column gets an unnamed value.
         UnboundTypeSetter.Invoke(wCol, CType(ResourceReader.ReadInt32(122084), DevExpress.Data.UnboundColumnType))
-        Dim wIndex As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(dataGrid), wCol)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(dataGrid), wCol)
         ReceiptPrinter2.Invoke(wCol, ResourceReader.ReadInt32(122088) <> 0)
 
         wCol = FieldColumnAdder.Invoke(UnitHolder.Invoke(dataGrid), StringTable2.GetString(235954))

@@ -13,7 +13,7 @@ Partial Public Class frmReceivedMain
         ' UnboundType decides whether the grid reads this field from the data source or expects
         ' its values from an expression or a CustomUnboundColumnData handler.
         col.UnboundType = Support.ResourceReader.ReadInt32(123628)
-        Dim columnIndex As Integer = gvReceivedList.Columns.IndexOf(col)
+        gvReceivedList.Columns.IndexOf(col)
         col.Visible = Support.ResourceReader.ReadInt32(123632) <> 0
         col = gvReceivedList.Columns.AddField(Support.StringTable2.GetString(27341))
         col.Caption = Support.StringTable2.GetString(27360)

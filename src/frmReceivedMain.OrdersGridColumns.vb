@@ -27,7 +27,7 @@ Partial Public Class frmReceivedMain
         col = grdViewReceivedOrders.Columns.AddField("OrderID")                 ' رقم الأمر
         col.Caption = "OrderID"
         col.UnboundType = UnboundColumnType.Integer
-        Dim iOrderIndex As Integer = grdViewReceivedOrders.Columns.IndexOf(col)
+        grdViewReceivedOrders.Columns.IndexOf(col)
         col.Visible = True
 
         col = grdViewReceivedOrders.Columns.AddField("OrderDate")               ' تاريخ الأمر
@@ -60,7 +60,7 @@ Partial Public Class frmReceivedMain
             .DisplayFormat.FormatString = NumericFormat_glbl(0)
             .AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
             .AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
-            Dim iItemsIndex As Integer = grdViewReceivedOrders.Columns.IndexOf(col)
+            grdViewReceivedOrders.Columns.IndexOf(col)
             col.Visible = True
         End With
 
@@ -72,7 +72,7 @@ Partial Public Class frmReceivedMain
             .DisplayFormat.FormatString = NumericFormat_glbl(0)
             .AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
             .AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
-            Dim iTotalIndex As Integer = grdViewReceivedOrders.Columns.IndexOf(col)
+            grdViewReceivedOrders.Columns.IndexOf(col)
             col.Visible = True
         End With
 

@@ -18,7 +18,7 @@ Partial Public Class frmReceivedMain
         Col = GV_Received.Columns.AddVisible(FLD_RECEIVED_ID)
         Col.Caption = FLD_RECEIVED_ID
         Col.UnboundType = DevExpress.Data.UnboundColumnType.Integer
-        Dim q As Integer = GV_Received.Columns.IndexOf(Col)
+        GV_Received.Columns.IndexOf(Col)
         Col.Visible = False
 
         Col = GV_Received.Columns.AddVisible(FLD_COMPANY)

@@ -46,8 +46,8 @@ Partial Public Class frmStartControl
             ' keeps whatever it showed before.
             isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134316), CompareMethod)) > ResourceReader.ReadInt32(134320)
             If isMatch Then
-                Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134324), MessageBoxButtons), CType(ResourceReader.ReadInt32(134328), MessageBoxIcon))
-                Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
+                MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134324), MessageBoxButtons), CType(ResourceReader.ReadInt32(134328), MessageBoxIcon))
+                ProcessStarter.Execute(StringTable2.GetString(264757))
                 ' The closing flag is set before ApplicationExiter runs, so that call already sees the
                 ' new value.
                 AppFlags.IsClosing = ResourceReader.ReadInt32(134332) <> 0
@@ -88,8 +88,8 @@ Partial Public Class frmStartControl
             End If
             isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134348), CompareMethod)) > ResourceReader.ReadInt32(134352)
             If isMatch Then
-                Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
-                Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
+                MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
+                ProcessStarter.Execute(StringTable2.GetString(264757))
                 AppFlags.IsClosing = ResourceReader.ReadInt32(134364) <> 0
                 ApplicationExiter.Run()
             End If
@@ -128,8 +128,8 @@ Partial Public Class frmStartControl
             End If
             isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134380), CompareMethod)) > ResourceReader.ReadInt32(134384)
             If isMatch Then
-                Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
-                Dim startedProcess As Process = ProcessStarter.Execute(StringTable2.GetString(264757))
+                MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
+                ProcessStarter.Execute(StringTable2.GetString(264757))
                 AppFlags.IsClosing = ResourceReader.ReadInt32(134396) <> 0
                 ApplicationExiter.Run()
             End If
@@ -142,7 +142,7 @@ Partial Public Class frmStartControl
         ' WindowShower run only for a new instance.
         If OpenFormsGetter.Invoke().OfType(Of frmCustomer)().Any() Then
             Dim customerForm As frmCustomer = ReportContext.ActiveDocument.frmCustomer
-            Dim focused As Boolean = Holder043.Invoke(customerForm)
+            Holder043.Invoke(customerForm)
             DockSetter.Invoke(customerForm, CType(ResourceReader.ReadInt32(134404), DockStyle))
             customerForm = CustomerFormHolder.Value
         Else
@@ -159,7 +159,7 @@ Partial Public Class frmStartControl
         ' Same reuse-or-create steps as the customer screen, for the employee screen.
         If OpenFormsGetter.Invoke().OfType(Of frmEmployee)().Any() Then
             Dim employeeForm As frmEmployee = ReportContext.ActiveDocument.frmEmployee
-            Dim focused As Boolean = Holder043.Invoke(employeeForm)
+            Holder043.Invoke(employeeForm)
             DockSetter.Invoke(employeeForm, CType(ResourceReader.ReadInt32(134416), DockStyle))
             employeeForm = EmployeeFormHolder.Value
         Else
@@ -176,7 +176,7 @@ Partial Public Class frmStartControl
         ' Same reuse-or-create steps as the customer screen, for the product screen.
         If OpenFormsGetter.Invoke().OfType(Of frmProduct)().Any() Then
             Dim productForm As frmProduct = ReportContext.ActiveDocument.frmProduct
-            Dim focused As Boolean = Holder043.Invoke(productForm)
+            Holder043.Invoke(productForm)
             DockSetter.Invoke(productForm, CType(ResourceReader.ReadInt32(134428), DockStyle))
             productForm = ProductFormHolder.ProductForm
         Else
@@ -196,7 +196,7 @@ Partial Public Class frmStartControl
         Dim isOpen As Boolean = OpenFormsGetter.Invoke().OfType(Of frmInvoiceDetail)().Any()
         If isOpen Then
             invoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
-            Dim detailFocused As Boolean = Holder043.Invoke(invoiceDetail)
+            Holder043.Invoke(invoiceDetail)
             DockSetter.Invoke(invoiceDetail, CType(ResourceReader.ReadInt32(134436), DockStyle))
             invoiceDetail = InvoiceDetailFormHolder.Form
         Else
@@ -205,7 +205,7 @@ Partial Public Class frmStartControl
             isOpen = OpenFormsGetter.Invoke().OfType(Of frmInvoiceMain)().Any()
             If isOpen Then
                 invoiceMain = ReportContext.ActiveDocument.frmInvoiceMain
-                Dim mainFocused As Boolean = Holder043.Invoke(invoiceMain)
+                Holder043.Invoke(invoiceMain)
                 DockSetter.Invoke(invoiceMain, CType(ResourceReader.ReadInt32(134440), DockStyle))
                 invoiceMain = InvoiceMainFormHolder.Value
             Else

@@ -12,7 +12,7 @@ Partial Public Class frmStockMain
         GridColumnIndex = GridViewDetial.Columns.AddField(R(241398))
         GridColumnIndex.Caption = R(241398)
         GridColumnIndex.UnboundType = DevExpress.Data.UnboundColumnType.String
-        Dim ColumnPosition As Integer = GridViewDetial.Columns.IndexOf(GridColumnIndex)
+        GridViewDetial.Columns.IndexOf(GridColumnIndex)
         ' Hidden columns stay in the view, so their field values can still be read per row.
         GridColumnIndex.Visible = False
 

@@ -20,16 +20,16 @@ Partial Public Class frmStockMain
         ' Each call builds a new table rather than clearing the old one, so a grid still bound to
         ' the previous table keeps its rows.
         _stockTable = New DataTable()
-        Dim idColumn As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(241398), GetType(Integer))
-        Dim numberColumn As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(27341), GetType(Integer))
-        Dim dateColumn As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(235996), GetType(Date))
-        Dim textColumn1 As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(235954), GetType(String))
-        Dim textColumn2 As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
-        Dim textColumn3 As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(32563), GetType(String))
-        Dim textColumn4 As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(32635), GetType(String))
-        Dim valueColumn1 As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(32664), GetType(Double))
-        Dim valueColumn2 As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(32714), GetType(Double))
-        Dim valueColumn3 As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(134567), GetType(Double))
+        _stockTable.Columns.Add(StringTable2.GetString(241398), GetType(Integer))
+        _stockTable.Columns.Add(StringTable2.GetString(27341), GetType(Integer))
+        _stockTable.Columns.Add(StringTable2.GetString(235996), GetType(Date))
+        _stockTable.Columns.Add(StringTable2.GetString(235954), GetType(String))
+        _stockTable.Columns.Add(StringTable2.GetString(27406), GetType(String))
+        _stockTable.Columns.Add(StringTable2.GetString(32563), GetType(String))
+        _stockTable.Columns.Add(StringTable2.GetString(32635), GetType(String))
+        _stockTable.Columns.Add(StringTable2.GetString(32664), GetType(Double))
+        _stockTable.Columns.Add(StringTable2.GetString(32714), GetType(Double))
+        _stockTable.Columns.Add(StringTable2.GetString(134567), GetType(Double))
         ' The shared connection is opened only in that one state. In any other state it is used as
         ' it is.
         If DatabaseModule.Connection.State = ResourceReader.ReadInt32(136880) Then DatabaseModule.Connection.Open()
@@ -58,7 +58,7 @@ Partial Public Class frmStockMain
     End Function
 
     Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bni_Filter.Click
-        Dim dlg As DialogResult = ReportContext.ActiveDocument.OptionsDialog.ShowDialog()
+        ReportContext.ActiveDocument.OptionsDialog.ShowDialog()
         If DatabaseModule.IsInitialized = CBool(ResourceReader.ReadInt32(136936)) Then Exit Sub
         DxGrid1.DataSource = BuildStockTable(CByte(ResourceReader.ReadInt32(136940)))
         InitializeGridColumns()

@@ -81,7 +81,7 @@ Partial Public Class frmStockMain
         Dim countItem As GridGroupSummaryItem = New GridGroupSummaryItem()
         countItem.FieldName = StringTable2.GetString(235996)
         countItem.SummaryType = CType(ResourceReader.ReadInt32(136164), SummaryItemType)
-        Dim countIndex As Integer = dgvStockView.GroupSummary.Add(countItem)
+        dgvStockView.GroupSummary.Add(countItem)
         Dim totalItem As GridGroupSummaryItem = New GridGroupSummaryItem()
         totalItem.FieldName = StringTable2.GetString(134567)
         totalItem.SummaryType = CType(ResourceReader.ReadInt32(136168), SummaryItemType)
@@ -89,7 +89,7 @@ Partial Public Class frmStockMain
         ' The total is placed in the group footer under its own column rather than in the group
         ' row.
         totalItem.ShowInGroupColumnFooter = dgvStockView.Columns(StringTable2.GetString(134567))
-        Dim totalIndex As Integer = dgvStockView.GroupSummary.Add(totalItem)
+        dgvStockView.GroupSummary.Add(totalItem)
     End Sub
 
 End Class

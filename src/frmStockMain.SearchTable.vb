@@ -40,11 +40,11 @@ Partial Public Class frmStockMain
         _stockTable = New DataTable()
         ' The column names are the same strings used to read the reader fields below. The order of
         ' these Add calls must match the order of the values in the row array.
-        Dim colId As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(241398), GetType(Integer))
-        Dim colNo As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(27341), GetType(Integer))
-        Dim colName As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(235954), GetType(String))
-        Dim colDate As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(235996), GetType(DateTime))
-        Dim colAmount As DataColumn = _stockTable.Columns.Add(StringTable2.GetString(134567), GetType(Double))
+        _stockTable.Columns.Add(StringTable2.GetString(241398), GetType(Integer))
+        _stockTable.Columns.Add(StringTable2.GetString(27341), GetType(Integer))
+        _stockTable.Columns.Add(StringTable2.GetString(235954), GetType(String))
+        _stockTable.Columns.Add(StringTable2.GetString(235996), GetType(DateTime))
+        _stockTable.Columns.Add(StringTable2.GetString(134567), GetType(Double))
 
         ' The connection is opened only when it is in the given state, and it is not closed here,
         ' so later calls reuse it.
@@ -55,7 +55,7 @@ Partial Public Class frmStockMain
             RecordCount = ResourceReader.ReadInt32(135932)
             Do While DatabaseModule.Reader.Read()
                 If DatabaseModule.Reader.HasRows Then
-                    Dim NewRow As DataRow = _stockTable.Rows.Add(New Object() {
+                    _stockTable.Rows.Add(New Object() {
                         DatabaseModule.Reader(StringTable2.GetString(241398)),
                         DatabaseModule.Reader(StringTable2.GetString(27341)),
                         DatabaseModule.Reader(StringTable2.GetString(235954)).ToString(),
@@ -73,7 +73,7 @@ Partial Public Class frmStockMain
         ' The search box is cleared only after the query has used its text. Moving this above the
         ' query would make the filtered search use empty text.
         txtSearch.Text = ""
-        Dim IsFocused As Boolean = txtSearch.Focus()
+        txtSearch.Focus()
         ' The count includes every row read, added to the starting value set before the loop.
         lblRecordCount.Text = StringTable2.GetString(29531) & CStr(RecordCount) & StringTable2.GetString(29550)
 

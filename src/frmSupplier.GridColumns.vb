@@ -18,7 +18,7 @@ Partial Public Class frmSupplier
         ' CType from Integer to an enum does not check the value, so a stored number outside
         ' UnboundColumnType is accepted and kept as an undefined member.
         UnboundTypeSetter.Invoke(column, CType(ResourceReader.ReadInt32(140044), DevExpress.Data.UnboundColumnType))
-        Dim columnIndex As Integer = ColumnIndexFinder.Invoke(UnitHolder.Invoke(BodyMasterView1), column)
+        ColumnIndexFinder.Invoke(UnitHolder.Invoke(BodyMasterView1), column)
         ' Any nonzero stored value counts as True, so 2 or -1 behave the same as 1.
         ReceiptPrinter2.Invoke(column, ResourceReader.ReadInt32(140048) <> 0)
 

@@ -41,7 +41,7 @@ Partial Public Class frmSupplier
     Private Sub OnSupplierDialogClosed(sender As Object, e As EventArgs) Handles btnProvince.Click
         DatabaseModule.Caption = StringTable2.GetString(62543)
         ' ShowDialog blocks, so the state list is reloaded only after the list window has closed.
-        Dim result As DialogResult = My.Forms.frmManageDetail.ShowDialog()
+        My.Forms.frmManageDetail.ShowDialog()
         ' If the reader is not open, the state combo keeps the items and text it had before the
         ' dialog.
         If DatabaseModule.IsReaderOpen Then

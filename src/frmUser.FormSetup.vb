@@ -77,14 +77,14 @@ Partial Public Class frmUser
         grid.Font = New Font("pdf-intl", ResourceReader.ReadSingle(143456))
         ' The first argument is the column name and the second is the header text. This column
         ' uses the same string for both.
-        Dim columnIndex1 As Integer = grid.Columns.Add(StringTable2.GetString(278281), StringTable2.GetString(278281))
-        Dim columnIndex2 As Integer = grid.Columns.Add(StringTable2.GetString(278294), StringTable2.GetString(278307))
-        Dim columnIndex3 As Integer = grid.Columns.Add(StringTable2.GetString(277915), StringTable2.GetString(278328))
-        Dim columnIndex4 As Integer = grid.Columns.Add(StringTable2.GetString(278345), StringTable2.GetString(277932))
+        grid.Columns.Add(StringTable2.GetString(278281), StringTable2.GetString(278281))
+        grid.Columns.Add(StringTable2.GetString(278294), StringTable2.GetString(278307))
+        grid.Columns.Add(StringTable2.GetString(277915), StringTable2.GetString(278328))
+        grid.Columns.Add(StringTable2.GetString(278345), StringTable2.GetString(277932))
         checkColumn = New DataGridViewCheckBoxColumn()
         ' dgList is the same grid, so the check column comes after the four text columns. Its
         ' index is 4 when the grid starts empty.
-        Dim checkColumnIndex As Integer = dgList.Columns.Add(checkColumn)
+        dgList.Columns.Add(checkColumn)
         checkColumn.Name = StringTable2.GetString(278370)
         checkColumn.HeaderText = StringTable2.GetString(278393)
         ' The stored index must be an existing column (0–4 on an empty grid), or

@@ -49,7 +49,7 @@ Partial Public Class frmUser
             DatabaseModule.SqlText = SharedHolder031.Run(sqlParts)
         End If
         If SqlStatementRunner.Invoke(_dataBase, DatabaseModule.SqlText) Then
-            Dim result As DialogResult = ModalDialogShower.Invoke(ReportContext.ActiveDocument.SavedMessage)
+            ModalDialogShower.Invoke(ReportContext.ActiveDocument.SavedMessage)
             PendingEventsProcessor.Execute()
         End If
         PageLayout.Invoke(Holder41.Invoke(grdUsers))
@@ -91,7 +91,7 @@ Partial Public Class frmUser
     Private Sub OnNewClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         _isEditing = ResourceReader.ReadInt32(144068) <> 0
         SetControlsEnabled(ResourceReader.ReadInt32(144072) <> 0)
-        Dim focused As Boolean = Holder043.Invoke(txtUserName)
+        Holder043.Invoke(txtUserName)
     End Sub
 
     Private Sub SetControlsEnabled(ByVal enabled As Boolean)

@@ -14,16 +14,16 @@ Partial Public Class frmUser
     ''' </summary>
     Private Sub SaveUserClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
         If (txtLoginName.Text = "") Or IsNothing(txtLoginName.Text) Or (txtLoginName.Text.Length = 0) Then
-            Dim Rs As DialogResult = MessageBox.Show(My.Resources.LoginUninitialized, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(My.Resources.LoginUninitialized, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             txtLoginName.Focus()
         ElseIf txtLoginName.Text.Length < 3 Then
-            Dim Rs As DialogResult = MessageBox.Show(My.Resources.GeneralLastnameNotValid, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(My.Resources.GeneralLastnameNotValid, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             txtLoginName.Focus()
         ElseIf (txtPassword.Text = "") Or IsNothing(txtPassword.Text) Or (txtPassword.Text.Length = 0) Then
-            Dim Rs As DialogResult = MessageBox.Show(My.Resources.LoginPasswordNotValid, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(My.Resources.LoginPasswordNotValid, My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             txtPassword.Focus()
         ElseIf (txtCompleteName.Text = "") Or IsNothing(txtCompleteName.Text) Or (txtCompleteName.Text.Length = 0) Then
-            Dim Rs As DialogResult = MessageBox.Show("Please enter the user name.", My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Please enter the user name.", My.Resources.LoginUninitialize, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             txtCompleteName.Focus()
         Else
             ' The duplicate lookup runs only when the login differs, ignoring case, from the value
@@ -33,7 +33,7 @@ Partial Public Class frmUser
                 ' literal.
                 DatabaseModule.SqlText = "SELECT COUNT(*) FROM tblUser WHERE LoginName = '" & Replace(Trim(txtLoginName.Text), "'", "''") & "'"
                 If _dataBase.GetRecordCount(DatabaseModule.SqlText) > 0 Then
-                    Dim Rs As DialogResult = MessageBox.Show("The login name " & Trim(txtLoginName.Text) & " already exists.", "User", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    MessageBox.Show("The login name " & Trim(txtLoginName.Text) & " already exists.", "User", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     txtLoginName.Focus()
                     ' Leaving here skips SaveUserRecord, so a duplicate login is never saved.
                     Exit Sub
@@ -42,7 +42,7 @@ Partial Public Class frmUser
             If LCase(txtCompleteName.Text) <> LCase(txtCompleteName.Tag) Then
                 DatabaseModule.SqlText = "SELECT * FROM tblUser WHERE UserName = '" & Replace(txtCompleteName.Text, "'", "''") & "'"
                 If _dataBase.RecordExists(DatabaseModule.SqlText) Then
-                    Dim Rs As DialogResult = MessageBox.Show("This user name already exists.", "User", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    MessageBox.Show("This user name already exists.", "User", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     txtCompleteName.Focus()
                     Exit Sub
                 End If

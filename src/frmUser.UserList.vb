@@ -38,7 +38,7 @@ Partial Public Class frmUser
             lblXCount.Text = StringTable2.GetString(29531) & CStr(dgvXUser.RowCount) & StringTable2.GetString(35949)
             reader.Close()
         Catch ex As Exception
-            Dim result As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
         Finally
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try

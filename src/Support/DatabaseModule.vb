@@ -117,7 +117,7 @@ Module DatabaseModule
         Try
             Adapter = New OleDbDataAdapter(SqlText, Connection)
             DataSet = New DataSet
-            Dim rowCount As Integer = Adapter.Fill(DataSet)
+            Adapter.Fill(DataSet)
 
             ' Both branches read the one filled result set. Only the table and row indexes come
             ' from separate stored values.

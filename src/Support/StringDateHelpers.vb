@@ -240,7 +240,7 @@ Namespace Global.Support
             Try
                 ' GarbageCollectionRunner runs in Finally, so it runs after either the normal path or the error
                 ' path.
-                Dim v As Integer = ComObjectReleaser.Invoke(BoxedValueCopier.Invoke(texto))
+                ComObjectReleaser.Invoke(BoxedValueCopier.Invoke(texto))
                 texto = NothingHolder.Payload
             Catch exception As Exception
                 ProjectErrorSetter.Invoke(exception)
@@ -255,7 +255,7 @@ Namespace Global.Support
             ' The message box appears only when the count is above the bound. Otherwise the method
             ' returns with no dialog.
             If CInt(ProcessArrayMeter.GetProcessCount(ProcessesByNameFinder.Invoke(cadena))) > ResourceReader.ReadInt32(145100) Then
-                Dim dialogo_resultado As DialogResult = MessageBoxShower.Invoke(StringTable2.GetString(283673), StringTable2.GetString(283776), CType(ResourceReader.ReadInt32(145104), MessageBoxButtons), CType(ResourceReader.ReadInt32(145108), MessageBoxIcon))
+                MessageBoxShower.Invoke(StringTable2.GetString(283673), StringTable2.GetString(283776), CType(ResourceReader.ReadInt32(145104), MessageBoxButtons), CType(ResourceReader.ReadInt32(145108), MessageBoxIcon))
                 Return ResourceReader.ReadInt32(145112) <> 0
             Else
                 Return ResourceReader.ReadInt32(145116) <> 0
