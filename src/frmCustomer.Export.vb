@@ -19,7 +19,7 @@ Partial Public Class frmCustomer
         ' With #,### a count of 1234 shows as "1,234".
         colCustomer.SummaryItem.DisplayFormat = "จำนวน {0:#,###}"
         ' Each call adds another count item to the group summaries.
-        Dim G_Customer As GridGroupSummaryItem = grvCUFM.GroupSummary.Add(SummaryItemType.Count, "CUFM_CODE")
+        grvCUFM.GroupSummary.Add(SummaryItemType.Count, "CUFM_CODE")
         mnuGroup.Visible = False
         mnuUnGroup.Visible = True
     End Sub

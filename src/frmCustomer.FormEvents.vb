@@ -168,7 +168,7 @@ Partial Public Class frmCustomer
         colBalance.SummaryItem.DisplayFormat = "{0:n2}"
         colBalance.DisplayFormat.FormatType = FormatType.Numeric
         ' This adds a per-group sum of Balance on top of the grand total set on the column above.
-        Dim itemBalance As GridGroupSummaryItem = grvCustomerGroup.GroupSummary.Add(SummaryItemType.Sum, "Balance")
+        grvCustomerGroup.GroupSummary.Add(SummaryItemType.Sum, "Balance")
 
         Dim colName As New GridColumn
         colName = grvCustomerGroup.Columns("Name")
@@ -176,7 +176,7 @@ Partial Public Class frmCustomer
         ' The resource text is used as a format string, so it must contain {0} for the name count
         ' to appear.
         colName.SummaryItem.DisplayFormat = ItemText("lblCountNumber", "System.Windows.Forms.Label.txt")
-        Dim itemName As GridGroupSummaryItem = grvCustomerGroup.GroupSummary.Add(SummaryItemType.Count, "Name")
+        grvCustomerGroup.GroupSummary.Add(SummaryItemType.Count, "Name")
 
         ' Edit and Delete are hidden from the moment the form loads.
         btnEdit.Visible = False

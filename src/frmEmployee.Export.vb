@@ -114,7 +114,7 @@ Partial Public Class frmEmployee
         clID.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
         clID.SummaryItem.DisplayFormat = "{0}"
         ' Add a group summary item.
-        Dim groupItem As DevExpress.XtraGrid.GridGroupSummaryItem = gvEmployee.GroupSummary.Add(DevExpress.Data.SummaryItemType.Count, "EmployeeID")
+        gvEmployee.GroupSummary.Add(DevExpress.Data.SummaryItemType.Count, "EmployeeID")
         ' After a reload no row is chosen, so Edit and Delete stay off until one is.
         btnEdit.Enabled = False
         btnDelete.Enabled = False

@@ -103,12 +103,12 @@ Partial Public Class frmEmployee
         ' gives a separate total for each group.
         clmtotalYearly.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(43280), SummaryItemType)
         clmtotalYearly.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
-        Dim groupTotal As GridGroupSummaryItem = Me.grdEmployeeView.GroupSummary.Add(CType(ResourceReader.ReadInt32(43284), SummaryItemType), StringTable2.GetString(27584))
+        Me.grdEmployeeView.GroupSummary.Add(CType(ResourceReader.ReadInt32(43284), SummaryItemType), StringTable2.GetString(27584))
 
         Dim clmNbDeclaracion As New GridColumn
         clmNbDeclaracion = Me.grdEmployeeView.Columns(StringTable2.GetString(17092))
         clmNbDeclaracion.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(43288), SummaryItemType)
         clmNbDeclaracion.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        Dim group As GridGroupSummaryItem = Me.grdEmployeeView.GroupSummary.Add(CType(ResourceReader.ReadInt32(43292), SummaryItemType), StringTable2.GetString(17092))
+        Me.grdEmployeeView.GroupSummary.Add(CType(ResourceReader.ReadInt32(43292), SummaryItemType), StringTable2.GetString(17092))
     End Sub
 End Class

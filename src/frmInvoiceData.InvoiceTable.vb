@@ -66,12 +66,12 @@ Partial Public Class frmInvoiceData
         QuantityColumn.SummaryItem.DisplayFormat = "Total of {0:N0}"
         ' The column SummaryItem feeds the view footer, and this entry adds the same sum to every
         ' group footer.
-        Dim QuantityGroupItem As DevExpress.XtraGrid.GridGroupSummaryItem = gvTransactions.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, StringTable2.GetString(27584))
+        gvTransactions.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, StringTable2.GetString(27584))
         Dim AmountGridColumn As New DevExpress.XtraGrid.Columns.GridColumn
         AmountGridColumn = gvTransactions.Columns(StringTable2.GetString(17092))
         AmountGridColumn.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         AmountGridColumn.SummaryItem.DisplayFormat = "Total of {0:C2}"
-        Dim AmountGroupItem As DevExpress.XtraGrid.GridGroupSummaryItem = gvTransactions.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, StringTable2.GetString(17092))
+        gvTransactions.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, StringTable2.GetString(17092))
     End Sub
 
     Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs)

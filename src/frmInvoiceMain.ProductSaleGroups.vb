@@ -27,19 +27,19 @@ Partial Public Class frmInvoiceMain
         col = GridView_Products.Columns.ColumnByFieldName(BaseProductsGridFieldNames.GroupEnabled)
         col.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Custom
         col.SummaryItem.FieldName = BaseProductsGridFieldNames.GroupDueAmount
-        Dim groupItem As GridGroupSummaryItem = GridView_Products.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupDueAmount)
+        GridView_Products.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupDueAmount)
 
         col_GrofitInSalePercent = New GridColumn
         col_GrofitInSalePercent = GridView_Products.Columns.ColumnByFieldName(BaseProductsGridFieldNames.GroupProductProfit)
         col_GrofitInSalePercent.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Custom
         col_GrofitInSalePercent.SummaryItem.FieldName = BaseProductsGridFieldNames.GroupProductProfit
-        Dim groupItem_Profit As GridGroupSummaryItem = GridView_Products.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupProductProfit)
+        GridView_Products.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupProductProfit)
 
         Dim col_PriceWithVatBuy As New GridColumn
         col_PriceWithVatBuy = GridView_Products.Columns.ColumnByFieldName(BaseProductsGridFieldNames.GroupPriceWithVatBuy)
         col_PriceWithVatBuy.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Custom
         col_PriceWithVatBuy.SummaryItem.FieldName = BaseProductsGridFieldNames.GroupPriceWithVatBuy
-        Dim groupItem_PriceWithVatBuy As GridGroupSummaryItem = GridView_Products.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupPriceWithVatBuy)
+        GridView_Products.GroupSummary.Add(DevExpress.Data.SummaryItemType.Sum, BaseProductsGridFieldNames.GroupPriceWithVatBuy)
 
     End Sub
 

@@ -85,13 +85,13 @@ Partial Public Class frmQuotationToInvoice
         firstColumn.SummaryItem.SummaryType = SummaryItemType.Sum
         firstColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
         ' Sums the same field per group, alongside the grand total in the footer.
-        Dim firstGroupItem As GridGroupSummaryItem = GridView9.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(27584))
+        GridView9.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(27584))
 
         Dim secondColumn As GridColumn = New GridColumn()
         secondColumn = GridView9.Columns(StringTable2.GetString(183666))
         secondColumn.SummaryItem.SummaryType = SummaryItemType.Sum
         secondColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        Dim secondGroupItem As GridGroupSummaryItem = GridView9.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(183666))
+        GridView9.GroupSummary.Add(SummaryItemType.Sum, StringTable2.GetString(183666))
     End Sub
 
 End Class

@@ -27,19 +27,19 @@ Partial Public Class frmReceivedMain
         columnNoMaam.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(125328), SummaryItemType)
         columnNoMaam.SummaryItem.DisplayFormat = StringTable2.GetString(31600)
         ' Uses the same field name as the column lookup above, so both totals cover one field.
-        Dim sumNoMaam As GridGroupSummaryItem = Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125332), SummaryItemType), StringTable2.GetString(18436))
+        Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125332), SummaryItemType), StringTable2.GetString(18436))
 
         columnNoBuy = New GridColumn
         columnNoBuy = Me.grdViewProducts.Columns(StringTable2.GetString(27700))
         columnNoBuy.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(125336), SummaryItemType)
         columnNoBuy.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
-        Dim sumNoBuy As GridGroupSummaryItem = Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125340), SummaryItemType), StringTable2.GetString(27700))
+        Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125340), SummaryItemType), StringTable2.GetString(27700))
 
         Dim columnOther As GridColumn = New GridColumn
         columnOther = Me.grdViewProducts.Columns(StringTable2.GetString(235954))
         columnOther.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(125344), SummaryItemType)
         columnOther.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        Dim sumOther As GridGroupSummaryItem = Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125348), SummaryItemType), StringTable2.GetString(235954))
+        Me.grdViewProducts.GroupSummary.Add(CType(ResourceReader.ReadInt32(125348), SummaryItemType), StringTable2.GetString(235954))
 
     End Sub
 

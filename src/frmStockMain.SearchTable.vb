@@ -96,14 +96,14 @@ Partial Public Class frmStockMain
 
         Summary.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(135972), DevExpress.Data.SummaryItemType)
         Summary.SummaryItem.DisplayFormat = StringTable2.GetString(31518)
-        Dim TotalSummary As DevExpress.XtraGrid.GridGroupSummaryItem = grd_StockDetailView.GroupSummary.Add(CType(ResourceReader.ReadInt32(135976), DevExpress.Data.SummaryItemType), StringTable2.GetString(134567))
+        grd_StockDetailView.GroupSummary.Add(CType(ResourceReader.ReadInt32(135976), DevExpress.Data.SummaryItemType), StringTable2.GetString(134567))
 
         Dim Sum As DevExpress.XtraGrid.Columns.GridColumn = New DevExpress.XtraGrid.Columns.GridColumn()
         Sum = grd_StockDetailView.Columns(StringTable2.GetString(235954))
 
         Sum.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(135980), DevExpress.Data.SummaryItemType)
         Sum.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        Dim BillSummary As DevExpress.XtraGrid.GridGroupSummaryItem = grd_StockDetailView.GroupSummary.Add(CType(ResourceReader.ReadInt32(135984), DevExpress.Data.SummaryItemType), StringTable2.GetString(235954))
+        grd_StockDetailView.GroupSummary.Add(CType(ResourceReader.ReadInt32(135984), DevExpress.Data.SummaryItemType), StringTable2.GetString(235954))
     End Sub
 
 #End Region

@@ -174,13 +174,13 @@ Partial Public Class frmSupplier
         amountColumn.DisplayFormat.FormatType = CType(ResourceReader.ReadInt32(141972), FormatType)
         ' This group summary is shown in each group footer. SummaryItem above feeds the grid
         ' footer.
-        Dim amountGroupItem As GridGroupSummaryItem = GridView1.GroupSummary.Add(CType(ResourceReader.ReadInt32(141976), SummaryItemType), StringTable2.GetString(68370))
+        GridView1.GroupSummary.Add(CType(ResourceReader.ReadInt32(141976), SummaryItemType), StringTable2.GetString(68370))
 
         Dim countColumn As New GridColumn()
         countColumn = GridView1.Columns(StringTable2.GetString(232355))
         countColumn.SummaryItem.SummaryType = CType(ResourceReader.ReadInt32(141980), SummaryItemType)
         countColumn.SummaryItem.DisplayFormat = StringTable2.GetString(31559)
-        Dim countGroupItem As GridGroupSummaryItem = GridView1.GroupSummary.Add(CType(ResourceReader.ReadInt32(141984), SummaryItemType), StringTable2.GetString(232355))
+        GridView1.GroupSummary.Add(CType(ResourceReader.ReadInt32(141984), SummaryItemType), StringTable2.GetString(232355))
 
         btnPrint.Visible = ResourceReader.ReadInt32(141988) <> 0
         btnExport.Visible = ResourceReader.ReadInt32(141992) <> 0
