@@ -90,8 +90,7 @@ Namespace Global.Support
         End Function
 
         Function GetCurrentDayText() As String
-            Dim entrada_al_mes As String = DateCalculator.Invoke(SlotHolder026.Invoke(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144828), ResourceReader.ReadInt32(144832))
-            Return entrada_al_mes
+            Return DateCalculator.Invoke(SlotHolder026.Invoke(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144828), ResourceReader.ReadInt32(144832))
         End Function
 
         Function IsWeekendDay(ByVal dia_de_la_semana As Integer) As Boolean
