@@ -58,7 +58,7 @@ Partial Public Class arReceiptA4
         txtDetail01.Text = ""
         txtUnit.Text = ""
         txtDetail02.Text = ""
-        lblReceiptTitle.Text = UCase(CStr(My.Forms.frmInvoiceDetail.ReceiptTitle))
+        lblReceiptTitle.Text = UCase(My.Forms.frmInvoiceDetail.ReceiptTitle)
     End Sub
 
     Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
@@ -95,9 +95,9 @@ Partial Public Class arReceiptA4
             _doubleState += CDbl(txtAmount.Text)
         Else
             With ReportContext.ActiveDocument.InvoiceDetail
-                txtUnitPrice.Text = CStr(.BlankText)
-                txtTaxRate.Text = CStr(.BlankText)
-                txtAmount.Text = CStr(.BlankText)
+                txtUnitPrice.Text = .BlankText
+                txtTaxRate.Text = .BlankText
+                txtAmount.Text = .BlankText
             End With
         End If
         ' This must stay the last step, because every read above uses the current _intCounter row.

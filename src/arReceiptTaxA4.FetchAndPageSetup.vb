@@ -82,7 +82,7 @@ Partial Public Class arReceiptTaxA4
 		txtAccountInfo32.Text = ""
 		txtAccountInfo33.Text = ""
 		ref1.Text = My.Resources.ResourceManager.GetString("str232")
-		ref2.Text = Trim(CStr(parEtat.strBloc))
+		ref2.Text = Trim(parEtat.strBloc)
 
 	End Sub
 End Class

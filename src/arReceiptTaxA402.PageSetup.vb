@@ -71,7 +71,7 @@ Partial Public Class arReceiptTaxA402
         txtPrinterName.Text = Support.StringTable2.GetString(232)
         ' The paper source is turned into text and trimmed of surrounding spaces before it is
         ' shown.
-        txtPaperSource.Text = Trim(CStr(Me.Printer.PaperSource.SourceName))
+        txtPaperSource.Text = Trim(Me.Printer.PaperSource.SourceName)
 
     End Sub
 

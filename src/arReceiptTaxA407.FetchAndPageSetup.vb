@@ -101,7 +101,7 @@ Partial Public Class arReceiptTaxA407
         ' cleared.
         SetControlText(ConditionTextBox, Support.StringTable2.GetString(232))
         ' The printing user comes from the paper configuration and is set straight on the control.
-        PrintByTextBox.Text = CStr(Configurations.Paper.PrintBy)
+        PrintByTextBox.Text = Configurations.Paper.PrintBy
     End Sub
 
 End Class

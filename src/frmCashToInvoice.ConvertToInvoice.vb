@@ -19,7 +19,7 @@ Partial Public Class frmCashToInvoice
             _lastCashAmount = Support.ExpiryMonitor.Call(Support.GridViewCellValueReader.Invoke(SplitsView, Support.SelectedRowHandlesReader.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18392)), Support.StringTable2.GetString(27322)))
             ' Stops before any prompt when the amount fails either test, so no bill number is read
             ' and no flags are touched.
-            condition = Support.NothingChecker.Call(CObj(_lastCashAmount)) Or (If(_lastCashAmount > Support.ConstantTable.ReadInt32(18396), 1, 0) = Support.ConstantTable.ReadInt32(18400))
+            condition = Support.NothingChecker.Call(_lastCashAmount) Or (If(_lastCashAmount > Support.ConstantTable.ReadInt32(18396), 1, 0) = Support.ConstantTable.ReadInt32(18400))
             If condition Then
                 Exit Sub
             End If

@@ -32,7 +32,7 @@ Partial Public Class frmInvBillDetail
             ' Each row overwrites txtNum, so with several rows the last one read is what remains.
             While DataReaderAdvancer.Invoke(dtr)
                 SlotHolder075.Invoke(txtNum, SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11681))))
-                ControlTagSetter.Invoke(txtNum, CObj(TextToIntegerConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660))))))
+                ControlTagSetter.Invoke(txtNum, TextToIntegerConverter.Invoke(SelfHolder134.Invoke(Holder08.Invoke(dtr, StringTable2.GetString(11660)))))
             End While
         Catch exSql As Exception
             MessageShower.Invoke(ExceptionMessageReader.Invoke(exSql))
@@ -87,7 +87,7 @@ Partial Public Class frmInvBillDetail
         End If
         yearPart = ""
         If ObjectToBooleanConverter.Invoke(RowItemReader.Invoke(RowAccessor.Invoke(CommentHolder.Invoke(table), Support.ConstantTable.ReadInt32(49256)), Support.ConstantTable.ReadInt32(49260))) Then
-            yearValue = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49264)))
+            yearValue = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49264)))
             If yearValue < Support.ConstantTable.ReadInt32(49268) Then
                 yearValue = yearValue + Support.ConstantTable.ReadInt32(49272)
             End If
@@ -99,7 +99,7 @@ Partial Public Class frmInvBillDetail
         ' When dates are used, the query is filtered on both the formatted date and the year. The
         ' result is made from prefix, optional part, year, date and counter, in that order.
         If useDate Then
-            yearValue2 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49296)))
+            yearValue2 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49296)))
             If yearValue2 < Support.ConstantTable.ReadInt32(49300) Then
                 yearValue2 = yearValue2 + Support.ConstantTable.ReadInt32(49304)
             End If
@@ -132,7 +132,7 @@ Partial Public Class frmInvBillDetail
                 datePart2 = QrCodeHolder.Run(StringDateHelpers.FormatDateLong(CurrentDateTimeReader.Invoke()), Support.ConstantTable.ReadInt32(49384))
                 datePart2 = Formatter.Run(DayHolder.Run(StringTable2.GetString(19181), datePart2), Support.ConstantTable.ReadInt32(49388))
                 emptyDatePart = StringTable2.GetString(19181)
-                yearValue3 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49392)))
+                yearValue3 = TextToIntegerConverter.Invoke(Formatter.Run(SlotHolder026.Run(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), Support.ConstantTable.ReadInt32(49392)))
                 If yearValue3 < Support.ConstantTable.ReadInt32(49396) Then
                     yearValue3 = yearValue3 + Support.ConstantTable.ReadInt32(49400)
                 End If

@@ -12,9 +12,9 @@ Partial Public Class frmInvoiceData
         DatabaseModule.SqlText = StringTable2.GetString(104304)
         Select Case DocType
             Case 0
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & CStr(RecordStore.Product.CustomerId) & StringTable2.GetString(33667) & Me.FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & Me.FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(34012)
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & RecordStore.Product.CustomerId & StringTable2.GetString(33667) & Me.FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & Me.FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(34012)
             Case 1
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & CStr(RecordStore.Product.CustomerId) & StringTable2.GetString(33667) & Me.FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & Me.FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(105844)
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & RecordStore.Product.CustomerId & StringTable2.GetString(33667) & Me.FormatSqlDate(DatabaseModule.StartTime) & StringTable2.GetString(29784) & Me.FormatSqlDate(DatabaseModule.EndTime) & StringTable2.GetString(105844)
         End Select
         _invoiceTable = New DataTable
         ' Rows.Add in the read loop assigns values by position, so these columns must stay in the

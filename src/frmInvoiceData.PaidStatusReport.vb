@@ -21,13 +21,13 @@ Partial Public Class frmInvoiceData
 
             Case 0
 
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & CStr(RecordStore.Product.Code) & _
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & RecordStore.Product.Code & _
                 StringTable2.GetString(33667) & Me.FormatSqlDate(DatabaseModule.StartTime) & _
                 StringTable2.GetString(29784) & Me.FormatSqlDate(DatabaseModule.EndTime) & _
                 StringTable2.GetString(29799)
 
             Case 1
-                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & CStr(RecordStore.Product.Code) & _
+                DatabaseModule.SqlText = DatabaseModule.SqlText & StringTable2.GetString(105727) & RecordStore.Product.Code & _
                 StringTable2.GetString(33667) & Me.FormatSqlDate(DatabaseModule.StartTime) & _
                 StringTable2.GetString(29784) & Me.FormatSqlDate(DatabaseModule.EndTime) & _
                 StringTable2.GetString(107781)

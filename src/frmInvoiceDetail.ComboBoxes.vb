@@ -67,7 +67,7 @@ Partial Public Class frmInvoiceDetail
     Private Sub RefreshComboBoxStates(ByVal sender As Object, ByVal e As EventArgs) Handles cmbInvoiceType.SelectedIndexChanged
         ' When this holds, the status combo is set from the invoice type. Otherwise it is set from
         ' a value derived from its own current selection.
-        Dim matches As Boolean = SlotHolder078.Execute(PloverHolder.Invoke(cmbInvoiceType), CObj(ReceiptHolder.Invoke(cmbInvoiceType)), ResourceReader.ReadInt32(72736) <> 0)
+        Dim matches As Boolean = SlotHolder078.Execute(PloverHolder.Invoke(cmbInvoiceType), ReceiptHolder.Invoke(cmbInvoiceType), ResourceReader.ReadInt32(72736) <> 0)
         If matches Then
             SlotHolder075.Invoke(cmbInvoiceStatus, LateBoundTextReader.Invoke(cmbInvoiceType))
         Else

@@ -99,10 +99,10 @@ Partial Public Class frmQuotationDetail
                 Dim Unit = CType(ReportGrid(GridEdit).Name.Substring(ReportGrid(GridEdit).Name.Length - 1), String)
                 If String.IsNullOrEmpty(Unit) Then Unit = "1"
                 If Qty > SB1100.Cells(_SC100_Stock.colQty1_SC100) OrElse _
-                    CStr(Unit) <> UCase(SB1100.Cells(_SC100_Stock.colUnit1_SC100)) Then
+                    Unit <> UCase(SB1100.Cells(_SC100_Stock.colUnit1_SC100)) Then
                     Err = True
                 Else
-                    If ValidateUnit(CType(RowEdit.Cells(UG010002Quotation.colDESI01001_GridDet), String), CType(RowEdit.Cells(UG010002Quotation.colDESI02001_GridDet), String), CStr(Unit), _
+                    If ValidateUnit(CType(RowEdit.Cells(UG010002Quotation.colDESI01001_GridDet), String), CType(RowEdit.Cells(UG010002Quotation.colDESI02001_GridDet), String), Unit, _
                                     SB1100.Cells(_SC100_Stock.colUnit1_SC100), CType(RowEdit.Cells(UG010002Quotation.colIDUN100_GridDet), String), SB1100.Cells(_SC100_Stock.colIDUN100_SC100)) = False Then Err = True
                 End If
                 If Err Then DeleteRowFromGridDet(UQR)

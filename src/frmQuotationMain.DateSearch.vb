@@ -7,7 +7,7 @@ Partial Public Class frmQuotationMain
 
     Private Sub LoadQuotationData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchDate.Click
         Dim rowCounter, recordCount As Long
-        DatabaseModule.SqlText = "" & CStr(RecordStore.Defaults.Setting) & "" & FormatMyDate(dtpFrom.Value) & "" & FormatMyDate(dtpTo.Value) & ""
+        DatabaseModule.SqlText = "" & RecordStore.Defaults.Setting & "" & FormatMyDate(dtpFrom.Value) & "" & FormatMyDate(dtpTo.Value) & ""
         _quotationTable = New DataTable()
         _quotationTable.Columns.Add("", GetType(Integer))
         _quotationTable.Columns.Add("", GetType(Integer))

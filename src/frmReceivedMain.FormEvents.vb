@@ -36,7 +36,7 @@ Partial Public Class frmReceivedMain
 
     Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' KeyData includes modifier bits, so Shift+F1 or Ctrl+F5 match no case.
-        Dim KeyPress As Keys = CType(e.KeyData, Keys)
+        Dim KeyPress As Keys = e.KeyData
         Select Case KeyPress
             Case Keys.F1
                 txtProduct.Focus()

@@ -23,7 +23,7 @@ Partial Public Class frmStockMain
     Private Sub OnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyData carries the modifier bits, so only exact combinations match; Ctrl+Shift+S
         ' matches none of the branches below.
-        Dim modeEcran As System.Windows.Forms.Keys = CType(e.KeyData, System.Windows.Forms.Keys)
+        Dim modeEcran As System.Windows.Forms.Keys = e.KeyData
 
         If modeEcran = (Keys.Control Or Keys.S) Then
 

@@ -29,10 +29,10 @@ Namespace Global.Support
             Dim entrada_al_mes As String = ""
             ' All three numbers come from the same formatted string of fecha, so the parts always
             ' describe one date.
-            Dim dia_inicial As Integer = TextToIntegerConverter.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144664)))
-            Dim dia_final As Integer = TextToIntegerConverter.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144668), ResourceReader.ReadInt32(144672)))
+            Dim dia_inicial As Integer = TextToIntegerConverter.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(fecha, StringTable2.GetString(22572)), ResourceReader.ReadInt32(144664)))
+            Dim dia_final As Integer = TextToIntegerConverter.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(fecha, StringTable2.GetString(22572)), ResourceReader.ReadInt32(144668), ResourceReader.ReadInt32(144672)))
             Dim semana_actual As Integer
-            Dim extras As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144676)))
+            Dim extras As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(fecha, StringTable2.GetString(22572)), ResourceReader.ReadInt32(144676)))
             Dim matriz As String()
             ' The two branches differ only in the last slot and in the separator before it. Above
             ' the bound, that slot shows extras minus an adjustment, and entry 40116 replaces
@@ -64,9 +64,9 @@ Namespace Global.Support
         ''' </summary>
         Function FormatDateShort(ByVal fecha As Date) As String
             Dim entrada_al_mes As String = ""
-            Dim dia_inicial As Integer = TextToIntegerConverter.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144760)))
-            Dim dia_final As Integer = TextToIntegerConverter.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144764), ResourceReader.ReadInt32(144768)))
-            Dim extras As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(fecha), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144772)))
+            Dim dia_inicial As Integer = TextToIntegerConverter.Invoke(QrCodeHolder.Invoke(SlotHolder026.Invoke(fecha, StringTable2.GetString(22572)), ResourceReader.ReadInt32(144760)))
+            Dim dia_final As Integer = TextToIntegerConverter.Invoke(DateCalculator.Invoke(SlotHolder026.Invoke(fecha, StringTable2.GetString(22572)), ResourceReader.ReadInt32(144764), ResourceReader.ReadInt32(144768)))
+            Dim extras As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(fecha, StringTable2.GetString(22572)), ResourceReader.ReadInt32(144772)))
             Dim matriz As String() = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(144776))
             matriz(ResourceReader.ReadInt32(144780)) = Formatter.Invoke(DayHolder.Invoke(StringTable2.GetString(19181), SelfHolder007.Invoke(dia_final)), ResourceReader.ReadInt32(144784))
             matriz(ResourceReader.ReadInt32(144788)) = StringTable2.GetString(40113)
@@ -80,7 +80,7 @@ Namespace Global.Support
         Function GetCurrentSecondText() As String
             ' The current time is read once, so the comparison and the formatted result use the
             ' same reading.
-            Dim dia As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(19164)), ResourceReader.ReadInt32(144812)))
+            Dim dia As Integer = TextToIntegerConverter.Invoke(Formatter.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(19164)), ResourceReader.ReadInt32(144812)))
             ' Values below the bound are shifted by a fixed amount before formatting. The shift
             ' does not apply at or above the bound.
             If dia < ResourceReader.ReadInt32(144816) Then
@@ -90,7 +90,7 @@ Namespace Global.Support
         End Function
 
         Function GetCurrentDayText() As String
-            Return DateCalculator.Invoke(SlotHolder026.Invoke(CObj(CurrentDateTimeReader.Invoke()), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144828), ResourceReader.ReadInt32(144832))
+            Return DateCalculator.Invoke(SlotHolder026.Invoke(CurrentDateTimeReader.Invoke(), StringTable2.GetString(22572)), ResourceReader.ReadInt32(144828), ResourceReader.ReadInt32(144832))
         End Function
 
         Function IsWeekendDay(ByVal dia_de_la_semana As Integer) As Boolean
