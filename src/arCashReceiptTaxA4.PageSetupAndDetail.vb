@@ -61,7 +61,7 @@ Partial Public Class arCashReceiptTaxA4
 		' Row values come from the open cash detail form's grid, so that form must stay open while
 		' the report renders.
 		Dim form As frmCashDetail = ReportContext.ActiveDocument.CashDetail
-		Dim flag As Boolean = CBool(form.IncludeCode)
+		Dim flag As Boolean = form.IncludeCode
 		If flag Then
 			Me.TextBox26.Text = Trim(CStr(form.DetailGrid.Rows(_recordIndex).Cells(ResourceReader.ReadInt32(153616)).Value)) & StringTable2.GetString(69588) & Trim(CStr(form.DetailGrid.Rows(_recordIndex).Cells(ResourceReader.ReadInt32(153620)).Value))
 		Else
@@ -73,7 +73,7 @@ Partial Public Class arCashReceiptTaxA4
 		Me.TextBox32.Text = Trim(CStr(form.DetailGrid.Rows(_recordIndex).Cells(ResourceReader.ReadInt32(153632)).Value))
 		Me.TextBox28.Text = Format(CDbl(form.DetailGrid.Rows(_recordIndex).Cells(ResourceReader.ReadInt32(153636)).Value), StringTable2.GetString(9062))
 
-		flag = CBool(ReportContext.ActiveDocument.CashDetail.IncludeAmount)
+		flag = ReportContext.ActiveDocument.CashDetail.IncludeAmount
 		If flag Then
 			Me.TextBox29.Text = Format(CDbl(form.DetailGrid.Rows(_recordIndex).Cells(ResourceReader.ReadInt32(153640)).Value), StringTable2.GetString(9062))
 		Else

@@ -55,7 +55,7 @@ Partial Public Class arQuotationA4
         _pageNumber = _pageNumber + CInt(Support.ResourceReader.ReadInt32(168352))
         ' The test is strictly greater, so this branch is taken only once the count passes the
         ' configured row count, not when it equals it.
-        If _pageNumber > CInt(Globals.clsProduct.intCompanyDetailRowCount) Then
+        If _pageNumber > Globals.clsProduct.intCompanyDetailRowCount Then
             eArgs.EOF = CBool(Support.ResourceReader.ReadInt32(168356))
             Exit Sub
         Else

@@ -15,7 +15,7 @@ Partial Public Class arQuotationA4
 
 		' Only 0 (A4) and 1 (Letter) are handled; any other PaperFormat leaves PaperKind as it
 		' was.
-		Select Case CInt(Support.ReportContext.ActiveDocument.QuotationDetail.PaperFormat)
+		Select Case Support.ReportContext.ActiveDocument.QuotationDetail.PaperFormat
 			Case 0
 				PageSettings.PaperKind = Drawing.Printing.PaperKind.A4
 			Case 1
@@ -66,7 +66,7 @@ Partial Public Class arQuotationA4
 
 		' The remark is appended only when its cell is non-blank and ShowRemarks is set.
 		If Trim(CStr(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168396)).Value)) <> "" Then
-			If CBool(quotation.ShowRemarks) Then
+			If quotation.ShowRemarks Then
 				txtDesignation.Text = txtDesignation.Text & Support.StringTable2.GetString(130359) & Trim(CStr(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168412)).Value))
 			End If
 		End If
@@ -77,7 +77,7 @@ Partial Public Class arQuotationA4
 
 		txtPrixU.Text = Format(CDbl(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168424)).Value), Support.StringTable2.GetString(9062))
 
-		If CBool(Support.ReportContext.ActiveDocument.QuotationDetail.DiscountAsAmount) Then
+		If Support.ReportContext.ActiveDocument.QuotationDetail.DiscountAsAmount Then
 			txtRemise.Text = Format(CDbl(quotation.dgvDetail.Rows(_itemCounter).Cells(Support.ResourceReader.ReadInt32(168428)).Value), Support.StringTable2.GetString(9062))
 		Else
 			' A percentage discount prints the raw cell value plus a suffix string, without the

@@ -10,7 +10,7 @@ Partial Public Class arQuotationA402
         txtDescription.Text = Trim(CStr(frm.dgvDetails.Rows(_currentRow).Cells("sDes").Value))
         Dim isChecked As Boolean
         If Trim(CStr(frm.dgvDetails.Rows(_currentRow).Cells("dWrantyExp").Value)) <> "" Then
-            isChecked = CBool(frm.ShowWarranty)
+            isChecked = frm.ShowWarranty
             If isChecked Then txtDescription.Text = txtDescription.Text & "Warranty : " & Trim(CStr(frm.dgvDetails.Rows(_currentRow).Cells("dWrantyExp").Value))
         End If
         txtQty.Text = Format(CDbl(frm.dgvDetails.Rows(_currentRow).Cells("iQty").Value), "#,##0.00")

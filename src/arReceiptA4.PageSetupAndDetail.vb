@@ -12,7 +12,7 @@ Partial Public Class arReceiptA4
             .Orientation = CType(ResourceReader.ReadInt32(181720), DataDynamics.ActiveReports.Document.PageOrientation)
             ' Only case 2 also sets a custom width and height. A paper type outside 0 to 2 leaves
             ' PaperKind as it was.
-            Select Case CInt(My.Forms.frmInvoiceDetail.PaperType)
+            Select Case My.Forms.frmInvoiceDetail.PaperType
                 Case 0
                     .PaperKind = CType(ResourceReader.ReadInt32(181724), PaperKind)
                 Case 1
@@ -64,24 +64,24 @@ Partial Public Class arReceiptA4
     Private Sub FormatDetail(sender As Object, e As EventArgs) Handles Detail1.Format
         txtRowNumber.Text = _intState & StringTable2.GetString(3425)
         With ReportContext.ActiveDocument.InvoiceDetail
-            If CBool(.ShowProductCode) Then
+            If .ShowProductCode Then
                 txtDescription.Text = Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181744)).Value)) & StringTable2.GetString(69588) & Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181748)).Value))
             Else
                 txtDescription.Text = Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181752)).Value))
             End If
             ' The note is appended only when this cell is non-blank and ShowNote is set.
             If Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181756)).Value)) <> "" Then
-                If CBool(.ShowNote) Then
+                If .ShowNote Then
                     txtDescription.Text = txtDescription.Text & StringTable2.GetString(130359) & Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181772)).Value))
                 End If
             End If
             txtQuantity.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181776)).Value), StringTable2.GetString(9062))
             txtUnit.Text = Trim(CStr(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181780)).Value))
         End With
-        If CBool(My.Forms.frmInvoiceDetail.ShowPrice) Then
+        If My.Forms.frmInvoiceDetail.ShowPrice Then
             With ReportContext.ActiveDocument.InvoiceDetail
                 txtUnitPrice.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181784)).Value), StringTable2.GetString(9062))
-                If CBool(My.Forms.frmInvoiceDetail.IsNumericTax) Then
+                If My.Forms.frmInvoiceDetail.IsNumericTax Then
                     txtTaxRate.Text = Format(CDbl(.grdDetail.Rows(_intCounter).Cells(ResourceReader.ReadInt32(181788)).Value), StringTable2.GetString(9062))
                 Else
                     ' The raw cell text is used here without CDbl, so a non-numeric tax value does

@@ -30,7 +30,7 @@ Partial Public Class arReceiptTax5x9
             With ReportContext.ActiveDocument.FormInvoiceDetail
                 ' Unsaved invoices print the entry screen's default amount in every figure field,
                 ' and remarks, reference and payment details are left as they were.
-                If CBool(.IsSaved) Then
+                If .IsSaved Then
 
                     ' CDbl throws on empty or non-numeric entry text, so every amount field on the
                     ' invoice screen must hold a number once the invoice is saved.
@@ -39,7 +39,7 @@ Partial Public Class arReceiptTax5x9
                     Me.lblDiscount.Text = StringTable2.GetString(295484) & .txtDiscountPercent.Text & StringTable2.GetString(10647)
                     Me.txtTax.Text = Format(CDbl(.txtTax.Text), StringTable2.GetString(9062))
                     Me.txtTax2.Text = Format(CDbl(.txtSecondTax.Text), StringTable2.GetString(9062))
-                    If CInt(.InvoiceType) = ResourceReader.ReadInt32(236968) Then
+                    If .InvoiceType = ResourceReader.ReadInt32(236968) Then
                         ' This reads back the discount and taxes already formatted on this report,
                         ' so those lines must run first and the format must give text CDbl can
                         ' parse. With subtotal 100, discount 10, tax 5 and second tax 3, this
@@ -52,7 +52,7 @@ Partial Public Class arReceiptTax5x9
                     ' The amount in words comes from the total re-parsed from its formatted text,
                     ' so it follows the printed figure rather than the raw entry.
                     Me.txtTotalInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(Me.txtTotal.Text)))
-                    If CBool(.IncludeReference) Then
+                    If .IncludeReference Then
                         ' Every occurrence of that string is removed before trimming, not just a
                         ' leading one.
                         Me.txtReference.Text = "" & Trim(Replace(.txtReference.Text, StringTable2.GetString(232), ""))
@@ -61,7 +61,7 @@ Partial Public Class arReceiptTax5x9
                     End If
                     ' Only modes 2 to 4 copy bank and cheque number; any other mode leaves the
                     ' payment fields' visibility unchanged.
-                    Select Case CInt(.PaymentMode)
+                    Select Case .PaymentMode
                         Case 0
                             Me.lblPaymentMode.Visible = ResourceReader.ReadInt32(236972) <> 0
                             Me.txtPaymentMode.Visible = ResourceReader.ReadInt32(236976) <> 0
@@ -132,17 +132,17 @@ Partial Public Class arReceiptTax5x9
         ' The previous due needs both the shop default and the invoice flag, while the previous
         ' balance below needs only the invoice flag.
         If RecordStore.Defaults.ShowPreviousDue Then
-            If CBool(ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance) Then
+            If ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance Then
                 ' CDbl throws if the previous balance is empty or not numeric.
-                Me.txtPreviousDue.Text = Format(CDbl(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
+                Me.txtPreviousDue.Text = Format(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance, StringTable2.GetString(22572))
                 Dim oldPreviousDueFont As Font = Me.txtPreviousDue.Font
                 Me.txtPreviousDue.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(237088))
                 If oldPreviousDueFont IsNot Nothing Then oldPreviousDueFont.Dispose()
             End If
         End If
 
-        If CBool(ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance) Then
-            Me.txtPreviousBalance.Text = Format(CDbl(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance), StringTable2.GetString(22572))
+        If ReportContext.ActiveDocument.FormInvoiceDetail.ShowPreviousBalance Then
+            Me.txtPreviousBalance.Text = Format(ReportContext.ActiveDocument.FormInvoiceDetail.PreviousBalance, StringTable2.GetString(22572))
             Dim oldPreviousBalanceFont As Font = Me.txtPreviousBalance.Font
             Me.txtPreviousBalance.Font = New Font(StringTable2.GetString(295511), ResourceReader.ReadSingle(237092))
             If oldPreviousBalanceFont IsNot Nothing Then oldPreviousBalanceFont.Dispose()
@@ -150,14 +150,14 @@ Partial Public Class arReceiptTax5x9
 
         ' Only the label prefix depends on the invoice type; the customer name is always taken
         ' from the entry screen.
-        If CInt(ReportContext.ActiveDocument.FormInvoiceDetail.InvoiceType) = ResourceReader.ReadInt32(237096) Then
+        If ReportContext.ActiveDocument.FormInvoiceDetail.InvoiceType = ResourceReader.ReadInt32(237096) Then
             Me.lblCustomer.Text = StringTable2.GetString(323279) & ReportContext.ActiveDocument.FormInvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
         Else
             Me.lblCustomer.Text = StringTable2.GetString(295544) & ReportContext.ActiveDocument.FormInvoiceDetail.txtCustomerName.Text & StringTable2.GetString(10647)
         End If
 
         With ReportContext.ActiveDocument.FormInvoiceDetail
-            Select Case CInt(.PrintMode)
+            Select Case .PrintMode
                 ' This range covers three consecutive print modes starting at the value read.
                 Case ResourceReader.ReadInt32(237100) To ResourceReader.ReadInt32(237100) + 2
                     Me.lblFooter1.Visible = ResourceReader.ReadInt32(237104) <> 0

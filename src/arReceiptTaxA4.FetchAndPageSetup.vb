@@ -37,7 +37,7 @@ Partial Public Class arReceiptTaxA4
 				.Orientation = PageOrientation.Portrait
 				' Values other than 0, 1 or 2 keep the current paper kind. A5 also sets its size
 				' explicitly, 14.8 by 21 cm.
-				Select Case CInt(parEtat.SiretOrder)
+				Select Case parEtat.SiretOrder
 					Case 0
 					.PaperKind = Printing.PaperKind.A4
 					Case 1

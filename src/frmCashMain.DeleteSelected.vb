@@ -30,7 +30,7 @@ Partial Public Class frmCashMain
             Exit Sub
         End If
         Dim liste As Integer() = SelectedRowHandlesReader.Invoke(CashGridView)
-        If CInt(Int32ArrayMeter.GetInt32Count(liste)) > ResourceReader.ReadInt32(16344) Then
+        If Int32ArrayMeter.GetInt32Count(liste) > ResourceReader.ReadInt32(16344) Then
             Dim rep As Byte = CByte(DefaultButtonMessageBoxShower.Invoke(StringTable2.GetString(34148), StringTable2.GetString(32208), CType(ResourceReader.ReadInt32(16348), MessageBoxButtons), CType(ResourceReader.ReadInt32(16352), MessageBoxIcon), CType(ResourceReader.ReadInt32(16356), MessageBoxDefaultButton)))
             If rep = ResourceReader.ReadInt32(16360) Then Exit Sub
         End If
@@ -39,7 +39,7 @@ Partial Public Class frmCashMain
         SM = ResourceReader.ReadInt32(16364)
         GridViewBeginUpdater.Invoke(CashGridView)
 
-        For idx As Integer = CInt(Int32ArrayMeter.GetInt32Count(liste)) - ResourceReader.ReadInt32(16368) To ResourceReader.ReadInt32(16428) Step ResourceReader.ReadInt32(16424)
+        For idx As Integer = Int32ArrayMeter.GetInt32Count(liste) - ResourceReader.ReadInt32(16368) To ResourceReader.ReadInt32(16428) Step ResourceReader.ReadInt32(16424)
             ' This per-row check can leave the whole method mid-loop. Remaining rows stay
             ' untouched, and neither the closing grid call nor the failure report runs.
             If ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(CashGridView, FocusedRowHandleReader.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub

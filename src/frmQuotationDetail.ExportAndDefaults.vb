@@ -156,7 +156,7 @@ Partial Public Class frmQuotationDetail
         ' the quotation on the 1st at 10:00 sets the 31st at 10:00.
         Me.dtValidTill.Value = Now.AddDays(RecordStore.Defaults.ValidityDays)
         ' This must run after dtValidTill is set, because it reads that value.
-        Me.lblValidDays.Text = StringDateHelpers.FormatDayDifference(CDate(Me.dtQuotationDate.Value), CDate(Me.dtValidTill.Value))
+        Me.lblValidDays.Text = StringDateHelpers.FormatDayDifference(Me.dtQuotationDate.Value, Me.dtValidTill.Value)
         Me.txtStatus.Text = DatabaseModule.GetRecordText(RecordStore.Defaults.StatusId)
         Me.txtStatus.Tag = RecordStore.Defaults.StatusId
     End Sub

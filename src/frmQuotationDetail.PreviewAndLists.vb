@@ -100,7 +100,7 @@ Partial Public Class frmQuotationDetail
         ' Inside this branch the key code is 13, which equals Keys.Enter, so Handled is always
         ' False and the Enter still reaches the control.
         If Asc(e.KeyChar) = 13 Then
-            e.Handled = (CInt(Asc(e.KeyChar)) <> Keys.Enter)
+            e.Handled = (Asc(e.KeyChar) <> Keys.Enter)
 
             SetNextControlFocus(sender)
         End If
@@ -108,7 +108,7 @@ Partial Public Class frmQuotationDetail
 
     Private Sub ValidateDecimalKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = 13 Then
-            e.Handled = (CInt(Asc(e.KeyChar)) <> Keys.Enter)
+            e.Handled = (Asc(e.KeyChar) <> Keys.Enter)
 
             SetNextControlFocus(sender)
         End If
@@ -122,7 +122,7 @@ Partial Public Class frmQuotationDetail
 
     Private Sub FilterIntegerKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = 13 Then
-            e.Handled = (CInt(Asc(e.KeyChar)) <> Keys.Enter)
+            e.Handled = (Asc(e.KeyChar) <> Keys.Enter)
 
             SetNextControlFocus(sender)
         Else

@@ -23,9 +23,9 @@ Partial Public Class frmQuotationDetail
         If dgvItem.RowCount = Support.ResourceReader.ReadInt32(103848) Then Exit Sub
         Try
             With dgvItem
-                Dim rowIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103852)).RowIndex)
+                Dim rowIndex As Integer = .SelectedCells(Support.ResourceReader.ReadInt32(103852)).RowIndex
                 If rowIndex = Support.ResourceReader.ReadInt32(103856) Then Exit Sub
-                Dim columnIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103860)).ColumnIndex)
+                Dim columnIndex As Integer = .SelectedCells(Support.ResourceReader.ReadInt32(103860)).ColumnIndex
                 Dim rows As DataGridViewRowCollection = .Rows
                 Dim row As DataGridViewRow = rows(rowIndex)
                 ' The same row object is removed and reinserted, so its cell values move with it.
@@ -44,9 +44,9 @@ Partial Public Class frmQuotationDetail
         If dgvItem.RowCount = Support.ResourceReader.ReadInt32(103876) Then Exit Sub
         Try
             With dgvItem
-                Dim rowIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103880)).RowIndex)
+                Dim rowIndex As Integer = .SelectedCells(Support.ResourceReader.ReadInt32(103880)).RowIndex
                 If rowIndex = .Rows.Count - Support.ResourceReader.ReadInt32(103884) Then Exit Sub
-                Dim columnIndex As Integer = CInt(.SelectedCells(Support.ResourceReader.ReadInt32(103888)).ColumnIndex)
+                Dim columnIndex As Integer = .SelectedCells(Support.ResourceReader.ReadInt32(103888)).ColumnIndex
                 Dim rows As DataGridViewRowCollection = .Rows
                 Dim row As DataGridViewRow = rows(rowIndex)
                 rows.Remove(row)

@@ -253,7 +253,7 @@ Namespace Global.Support
         Function ConfirmNonEmpty(ByVal cadena As String) As Boolean
             ' The message box appears only when the count is above the bound. Otherwise the method
             ' returns with no dialog.
-            If CInt(ProcessArrayMeter.GetProcessCount(ProcessesByNameFinder.Invoke(cadena))) > ResourceReader.ReadInt32(145100) Then
+            If ProcessArrayMeter.GetProcessCount(ProcessesByNameFinder.Invoke(cadena)) > ResourceReader.ReadInt32(145100) Then
                 MessageBoxShower.Invoke(StringTable2.GetString(283673), StringTable2.GetString(283776), CType(ResourceReader.ReadInt32(145104), MessageBoxButtons), CType(ResourceReader.ReadInt32(145108), MessageBoxIcon))
                 Return ResourceReader.ReadInt32(145112) <> 0
             Else
