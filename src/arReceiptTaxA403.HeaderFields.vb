@@ -23,17 +23,17 @@ Partial Public Class arReceiptTaxA403
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252336), ResourceReader.ReadInt32(252340)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252344)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252344)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252348))
                 Case 1
                     TextSetter.Invoke(Me.txtCopyType, StringTable2.GetString(328012))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252352), ResourceReader.ReadInt32(252356)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326111))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252360)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252360)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252364))
                 ' Case 2 is the only case that puts text into txtLblPrintStatusData. It is also
-                ' the only case that skips the ModuleRegistry call, so txtCopyType keeps that
+                ' the only case that skips the ReportControlHeightSetter call, so txtCopyType keeps that
                 ' setting from the design.
                 Case 2
                     TextSetter.Invoke(Me.txtCopyType, StringTable2.GetString(62108))
@@ -46,21 +46,21 @@ Partial Public Class arReceiptTaxA403
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252380), ResourceReader.ReadInt32(252384)))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252388)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252388)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252392))
                 Case 4
                     TextSetter.Invoke(Me.txtCopyType, StringTable2.GetString(328075))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252396), ResourceReader.ReadInt32(252400)))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252404)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252404)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252408))
                 Case 5
                     TextSetter.Invoke(Me.txtCopyType, StringTable2.GetString(325796))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252412), ResourceReader.ReadInt32(252416)))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252420)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252420)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252424))
             End Select
         Else
@@ -73,14 +73,14 @@ Partial Public Class arReceiptTaxA403
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252432), ResourceReader.ReadInt32(252436)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252440)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252440)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252444))
                 Case 1
                     TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252448), ResourceReader.ReadInt32(252452)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326111))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252456)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252456)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252460))
                 Case 2
                     TextSetter.Invoke(Me.txtCopyType, StringTable2.GetString(62108))
@@ -93,21 +93,21 @@ Partial Public Class arReceiptTaxA403
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252476), ResourceReader.ReadInt32(252480)))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252484)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252484)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252488))
                 Case 4
                     TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252492), ResourceReader.ReadInt32(252496)))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252500)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252500)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252504))
                 Case 5
                     TextSetter.Invoke(Me.txtCopyType, SelfHolder042.Run(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceDetail.txtCopyTitle)))
                     TextSetter.Invoke(Me.txtLblPrintStatusData, "")
                     TextSetter.Invoke(Me.txtAdditionalCopyText, StringTable2.GetString(326249))
                     Holder0452.Invoke(Me.txtCopyType, FontFactory.Run(StringTable2.GetString(295511), ResourceReader.ReadSingle(252508), ResourceReader.ReadInt32(252512)))
-                    ModuleRegistry.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252516)))
+                    ReportControlHeightSetter.Invoke(Me.txtCopyType, InstanceHolder108.Run(ResourceReader.ReadSingle(252516)))
                     Holder017.Invoke(Me.txtCopyType, ResourceReader.ReadInt32(252520))
             End Select
         End If

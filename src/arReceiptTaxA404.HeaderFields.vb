@@ -30,19 +30,19 @@ Partial Public Class arReceiptTaxA404
 					' stay on the receipt.
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326249))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256760)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256760)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256764), DataDynamics.ActiveReports.VerticalTextAlignment))
 				Case 1
 					TextSetter.Apply(txtCompanyName, StringTable2.GetString(328012))
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256768), CType(ResourceReader.ReadInt32(256772), FontStyle)))
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326111))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256776)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256776)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256780), DataDynamics.ActiveReports.VerticalTextAlignment))
 				Case 2
 					TextSetter.Apply(txtCompanyName, StringTable2.GetString(62108))
 					' Case 2 is the only company with a slogan. It is also the only one that skips
-					' the ModuleRegistry call on txtCompanyName, so that setting keeps its
+					' the ReportControlHeightSetter call on txtCompanyName, so that setting keeps its
 					' previous value.
 					TextSetter.Apply(txtCompanySlogan, StringTable2.GetString(324404))
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326111))
@@ -53,21 +53,21 @@ Partial Public Class arReceiptTaxA404
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326249))
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256796), CType(ResourceReader.ReadInt32(256800), FontStyle)))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256804)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256804)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256808), DataDynamics.ActiveReports.VerticalTextAlignment))
 				Case 4
 					TextSetter.Apply(txtCompanyName, StringTable2.GetString(328075))
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326249))
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256812), CType(ResourceReader.ReadInt32(256816), FontStyle)))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256820)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256820)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256824), DataDynamics.ActiveReports.VerticalTextAlignment))
 				Case 5
 					TextSetter.Apply(txtCompanyName, StringTable2.GetString(325796))
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326249))
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256828), CType(ResourceReader.ReadInt32(256832), FontStyle)))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256836)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256836)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256840), DataDynamics.ActiveReports.VerticalTextAlignment))
 			End Select
 		Else
@@ -81,14 +81,14 @@ Partial Public Class arReceiptTaxA404
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256848), CType(ResourceReader.ReadInt32(256852), FontStyle)))
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326249))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256856)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256856)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256860), DataDynamics.ActiveReports.VerticalTextAlignment))
 				Case 1
 					TextSetter.Apply(txtCompanyName, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCompany)))
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256864), CType(ResourceReader.ReadInt32(256868), FontStyle)))
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326111))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256872)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256872)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256876), DataDynamics.ActiveReports.VerticalTextAlignment))
 				Case 2
 					TextSetter.Apply(txtCompanyName, StringTable2.GetString(62108))
@@ -101,21 +101,21 @@ Partial Public Class arReceiptTaxA404
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326249))
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256892), CType(ResourceReader.ReadInt32(256896), FontStyle)))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256900)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256900)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256904), DataDynamics.ActiveReports.VerticalTextAlignment))
 				Case 4
 					TextSetter.Apply(txtCompanyName, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCompany)))
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326249))
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256908), CType(ResourceReader.ReadInt32(256912), FontStyle)))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256916)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256916)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256920), DataDynamics.ActiveReports.VerticalTextAlignment))
 				Case 5
 					TextSetter.Apply(txtCompanyName, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.InvoiceDetail.txtCompany)))
 					TextSetter.Apply(txtCompanySlogan, "")
 					TextSetter.Apply(txtCompanyActivity, StringTable2.GetString(326249))
 					Holder0452.Apply(txtCompanyName, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(256924), CType(ResourceReader.ReadInt32(256928), FontStyle)))
-					ModuleRegistry.Apply(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256932)))
+					ReportControlHeightSetter.Invoke(txtCompanyName, InstanceHolder108.Invoke(ResourceReader.ReadSingle(256932)))
 					Holder017.Apply(txtCompanyName, CType(ResourceReader.ReadInt32(256936), DataDynamics.ActiveReports.VerticalTextAlignment))
 			End Select
 		End If

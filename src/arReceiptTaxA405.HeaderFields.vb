@@ -31,17 +31,17 @@ Partial Public Class arReceiptTaxA405
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260424), ResourceReader.ReadInt32(260428)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260432)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260432)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260436))
                 Case 1
                     TextSetter.Apply(txtTitle, StringTable2.GetString(328012))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260440), ResourceReader.ReadInt32(260444)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326111))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260448)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260448)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260452))
                 ' Unlike the other cases, this one fills txtSubTitle and never calls
-                ' ModuleRegistry on txtTitle. Whatever that call sets stays as left by an earlier
+                ' ReportControlHeightSetter on txtTitle. Whatever that call sets stays as left by an earlier
                 ' copy or the designer.
                 Case 2
                     TextSetter.Apply(txtTitle, StringTable2.GetString(62108))
@@ -54,21 +54,21 @@ Partial Public Class arReceiptTaxA405
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260468), ResourceReader.ReadInt32(260472)))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260476)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260476)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260480))
                 Case 4
                     TextSetter.Apply(txtTitle, StringTable2.GetString(328075))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260484), ResourceReader.ReadInt32(260488)))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260492)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260492)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260496))
                 Case 5
                     TextSetter.Apply(txtTitle, StringTable2.GetString(325796))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260500), ResourceReader.ReadInt32(260504)))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260508)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260508)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260512))
             End Select
         Else
@@ -80,14 +80,14 @@ Partial Public Class arReceiptTaxA405
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260520), ResourceReader.ReadInt32(260524)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260528)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260528)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260532))
                 Case 1
                     TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260536), ResourceReader.ReadInt32(260540)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326111))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260544)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260544)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260548))
                 ' This case gives the same title, subtitle and copy note as in the first branch.
                 ' Only the font and layout slots differ, so txtCopyTitle is ignored for this copy.
@@ -102,21 +102,21 @@ Partial Public Class arReceiptTaxA405
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260564), ResourceReader.ReadInt32(260568)))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260572)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260572)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260576))
                 Case 4
                     TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260580), ResourceReader.ReadInt32(260584)))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260588)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260588)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260592))
                 Case 5
                     TextSetter.Apply(txtTitle, SelfHolder042.Invoke(Holder045.Apply(ReportContext.ActiveDocument.frmInvoiceDetail.txtCopyTitle)))
                     TextSetter.Apply(txtSubTitle, "")
                     TextSetter.Apply(txtCopyNote, StringTable2.GetString(326249))
                     Holder0452.Apply(txtTitle, FontFactory.Invoke(StringTable2.GetString(295511), ResourceReader.ReadSingle(260596), ResourceReader.ReadInt32(260600)))
-                    ModuleRegistry.Apply(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260604)))
+                    ReportControlHeightSetter.Invoke(txtTitle, InstanceHolder108.Invoke(ResourceReader.ReadSingle(260604)))
                     Holder017.Apply(txtTitle, ResourceReader.ReadInt32(260608))
             End Select
         End If

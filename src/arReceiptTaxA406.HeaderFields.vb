@@ -32,7 +32,7 @@ Partial Public Class arReceiptTaxA406
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264060), CType(ResourceReader.ReadInt32(264064), FontStyle)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264068)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264068)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264072), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 1
@@ -40,11 +40,11 @@ Partial Public Class arReceiptTaxA406
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264076), CType(ResourceReader.ReadInt32(264080), FontStyle)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326111))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264084)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264084)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264088), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 ' Case 2 is the only case that fills txtDescriptionProduct and the only one that
-                ' skips the ModuleRegistry call. Whatever that call sets on the title keeps the
+                ' skips the ReportControlHeightSetter call. Whatever that call sets on the title keeps the
                 ' value it had before this event.
                 Case 2
                     TextSetter.Invoke(txtPrestationTitleProduct, StringTable2.GetString(62108))
@@ -58,7 +58,7 @@ Partial Public Class arReceiptTaxA406
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264104), CType(ResourceReader.ReadInt32(264108), FontStyle)))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264112)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264112)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264116), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 4
@@ -66,7 +66,7 @@ Partial Public Class arReceiptTaxA406
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264120), CType(ResourceReader.ReadInt32(264124), FontStyle)))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264128)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264128)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264132), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 5
@@ -74,7 +74,7 @@ Partial Public Class arReceiptTaxA406
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264136), CType(ResourceReader.ReadInt32(264140), FontStyle)))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264144)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264144)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264148), DataDynamics.ActiveReports.VerticalTextAlignment))
 
             End Select
@@ -90,7 +90,7 @@ Partial Public Class arReceiptTaxA406
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264156), CType(ResourceReader.ReadInt32(264160), FontStyle)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264164)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264164)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264168), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 1
@@ -98,7 +98,7 @@ Partial Public Class arReceiptTaxA406
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264172), CType(ResourceReader.ReadInt32(264176), FontStyle)))
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326111))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264180)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264180)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264184), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 2
@@ -113,7 +113,7 @@ Partial Public Class arReceiptTaxA406
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264200), CType(ResourceReader.ReadInt32(264204), FontStyle)))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264208)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264208)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264212), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 4
@@ -121,7 +121,7 @@ Partial Public Class arReceiptTaxA406
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264216), CType(ResourceReader.ReadInt32(264220), FontStyle)))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264224)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264224)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264228), DataDynamics.ActiveReports.VerticalTextAlignment))
 
                 Case 5
@@ -129,7 +129,7 @@ Partial Public Class arReceiptTaxA406
                     TextSetter.Invoke(txtDescriptionProduct, "")
                     TextSetter.Invoke(txtCodeProduct, StringTable2.GetString(326249))
                     Holder0452.Invoke(txtPrestationTitleProduct, FontFactory.Call(StringTable2.GetString(295511), ResourceReader.ReadSingle(264232), CType(ResourceReader.ReadInt32(264236), FontStyle)))
-                    ModuleRegistry.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264240)))
+                    ReportControlHeightSetter.Invoke(txtPrestationTitleProduct, InstanceHolder108.Call(ResourceReader.ReadSingle(264240)))
                     Holder017.Invoke(txtPrestationTitleProduct, CType(ResourceReader.ReadInt32(264244), DataDynamics.ActiveReports.VerticalTextAlignment))
 
             End Select

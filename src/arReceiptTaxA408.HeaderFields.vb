@@ -33,17 +33,17 @@ Partial Public Class arReceiptTaxA408
                     ' txtTotalNet is cleared in every case except 2. That keeps text from an
                     ' earlier case from showing beside the symbol.
                     TextSetter.Invoke(txtTotalNet, "")
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270296)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270296)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270300))
                 Case 1
                     TextSetter.Invoke(txtTotalNetSymbol, StringTable2.GetString(328012))
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270304), ConstantTable.ReadInt32(270308)))
                     TextSetter.Invoke(txtTotalNet, "")
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270312)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270312)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270316))
                 Case 2
                     ' Case 2 is the only case that writes text into txtTotalNet. It also skips
-                    ' ModuleRegistry, so that setting on txtTotalNetSymbol stays as it was. This
+                    ' ReportControlHeightSetter, so that setting on txtTotalNetSymbol stays as it was. This
                     ' case is the same in both tables.
                     TextSetter.Invoke(txtTotalNetSymbol, StringTable2.GetString(62108))
                     TextSetter.Invoke(txtTotalNet, StringTable2.GetString(324404))
@@ -53,19 +53,19 @@ Partial Public Class arReceiptTaxA408
                     TextSetter.Invoke(txtTotalNetSymbol, StringTable2.GetString(62131))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270332), ConstantTable.ReadInt32(270336)))
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270340)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270340)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270344))
                 Case 4
                     TextSetter.Invoke(txtTotalNetSymbol, StringTable2.GetString(328075))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270348), ConstantTable.ReadInt32(270352)))
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270356)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270356)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270360))
                 Case 5
                     TextSetter.Invoke(txtTotalNetSymbol, StringTable2.GetString(325796))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270364), ConstantTable.ReadInt32(270368)))
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270372)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270372)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270376))
             End Select
         Else
@@ -79,13 +79,13 @@ Partial Public Class arReceiptTaxA408
                     TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270384), ConstantTable.ReadInt32(270388)))
                     TextSetter.Invoke(txtTotalNet, "")
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270392)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270392)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270396))
                 Case 1
                     TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270400), ConstantTable.ReadInt32(270404)))
                     TextSetter.Invoke(txtTotalNet, "")
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270408)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270408)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270412))
                 Case 2
                     TextSetter.Invoke(txtTotalNetSymbol, StringTable2.GetString(62108))
@@ -96,19 +96,19 @@ Partial Public Class arReceiptTaxA408
                     TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270428), ConstantTable.ReadInt32(270432)))
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270436)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270436)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270440))
                 Case 4
                     TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270444), ConstantTable.ReadInt32(270448)))
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270452)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270452)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270456))
                 Case 5
                     TextSetter.Invoke(txtTotalNetSymbol, SelfHolder042.Execute(Holder045.Invoke(ReportContext.ActiveDocument.InvoiceForm.CurrencyCode)))
                     TextSetter.Invoke(txtTotalNet, "")
                     Holder0452.Invoke(txtTotalNetSymbol, FontFactory.Execute(StringTable2.GetString(295511), ConstantTable.ReadSingle(270460), ConstantTable.ReadInt32(270464)))
-                    ModuleRegistry.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270468)))
+                    ReportControlHeightSetter.Invoke(txtTotalNetSymbol, InstanceHolder108.Execute(ConstantTable.ReadSingle(270468)))
                     Holder017.Invoke(txtTotalNetSymbol, ConstantTable.ReadInt32(270472))
             End Select
         End If

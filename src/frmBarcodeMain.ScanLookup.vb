@@ -129,7 +129,7 @@ Partial Public Class frmBarcodeMain
         Else
             condition = InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(5284)
             If condition Then
-                LoginValidator.Invoke(e, ResourceReader.ReadInt32(5288) <> 0)
+                KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(5288) <> 0)
                 ' Three strings are stripped from the typed code before lookup, each as a separate
                 ' replace on the current text.
                 SlotHolder075.Invoke(Txt_ScanCode, FiscalYearHolder.Execute(SelfHolder042.Execute(ControlTextGetter.Invoke(Txt_ScanCode)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(5292), ResourceReader.ReadInt32(5296), CType(ResourceReader.ReadInt32(5300), CompareMethod)))

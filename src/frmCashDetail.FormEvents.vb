@@ -57,46 +57,46 @@ Partial Public Class frmCashDetail
         ' each with its own stored key code and flags. On a match the key gets one flag and
         ' SlotHolder130 is called. Any other key gets a different flag.
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12960) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(12964) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(12964) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(12968) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(12968) <> 0)
         End If
     End Sub
 
     Private Sub HandleQuantityKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtQuantity.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12972) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(12976) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(12976) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(12980) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(12980) <> 0)
         End If
     End Sub
 
     Private Sub HandleRateKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRate.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12984) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(12988) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(12988) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(12992) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(12992) <> 0)
         End If
     End Sub
 
     Private Sub HandleDiscountKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDiscount.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(12996) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(13000) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(13000) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(13004) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(13004) <> 0)
         End If
     End Sub
 
     Private Sub HandleTaxKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtVatPercent.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13008) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(13012) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(13012) <> 0)
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(13016) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(13016) <> 0)
         End If
     End Sub
 
@@ -114,7 +114,7 @@ Partial Public Class frmCashDetail
         ' unrelated tests, so its meaning changes partway through the method.
         Dim condition As Boolean = KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13036)
         If condition Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(13040) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(13040) <> 0)
             condition = SlotHolder106.InvokeShared(Holder045.Invoke(txtRateNew), "", ResourceReader.ReadInt32(13044) <> 0) = ResourceReader.ReadInt32(13048) Or TextLengthReader.Invoke(Holder045.Invoke(txtRateNew)) = ResourceReader.ReadInt32(13052)
             If condition Then SlotHolder075.Invoke(txtRateNew, SelfHolder007.InvokeShared(ResourceReader.ReadInt32(13056)))
             ' This rewrite of txtRateNew runs on every match, whether or not the reset on the line
@@ -126,11 +126,11 @@ Partial Public Class frmCashDetail
             ' then compared with a stored value.
             condition = If(ReceiptHolder.Invoke(txtDecimals) > ResourceReader.ReadInt32(13060), 1, 0) = ResourceReader.ReadInt32(13064)
             If condition Then
-                LoginValidator.Invoke(e, StringDateHelpers.IsSignedDigitCode(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+                KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsSignedDigitCode(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
             Else
                 ' Unlike IsSignedDigitCode, this check also gets the current txtRateNew text, so
                 ' whether a key is accepted can depend on what has already been typed.
-                LoginValidator.Invoke(e, StringDateHelpers.IsDelimitedMatch(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)), Holder045.Invoke(txtRateNew)))
+                KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsDelimitedMatch(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)), Holder045.Invoke(txtRateNew)))
             End If
         End If
     End Sub
@@ -141,14 +141,14 @@ Partial Public Class frmCashDetail
 
     Private Sub HandleDescriptionKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDescription.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(13068) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(13072) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(13072) <> 0)
             ' The quantity text is rewritten before CalculateCashDetail runs, so the recalculation
             ' comes after the rewrite and not before it.
             SlotHolder075.Invoke(txtQuantity, ByteToTextConverter.Invoke(ByteParser.Invoke(Holder045.Invoke(txtQuantity))))
             CalculateCashDetail()
             SlotHolder130.InvokeShared(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsSignedDigitCode(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsSignedDigitCode(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 

@@ -19,7 +19,7 @@ Partial Public Class frmCashMain
             FormUpdater.Invoke(Me)
             ' When the grid check matches, the handler exits after rebinding, so no group
             ' summaries are added.
-            bFlag = (PanelRegistry.Invoke(grdViewLoadBook) = ResourceReader.ReadInt32(15696))
+            bFlag = (ViewRowCountReader.Invoke(grdViewLoadBook) = ResourceReader.ReadInt32(15696))
             If bFlag Then Exit Sub
 
             GridRefresher.Invoke(grdViewLoadBook)
@@ -62,7 +62,7 @@ Partial Public Class frmCashMain
         Dim sNewCmm() As String
         ' When this check on the grid matches, the handler does nothing, so no prompt is shown and
         ' no record is touched.
-        Dim bFlag As Boolean = (If(PanelRegistry.Invoke(grdViewLoadBook) > ResourceReader.ReadInt32(15720), 1, 0) = ResourceReader.ReadInt32(15724))
+        Dim bFlag As Boolean = (If(ViewRowCountReader.Invoke(grdViewLoadBook) > ResourceReader.ReadInt32(15720), 1, 0) = ResourceReader.ReadInt32(15724))
 
         If bFlag Then
         Else
@@ -122,7 +122,7 @@ Partial Public Class frmCashMain
                             ModalDialogShower.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
                         End If
                         GridViewRowDeleter.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook))
-                        ControlTextWriter.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(PanelRegistry.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
+                        ControlTextWriter.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(ViewRowCountReader.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
                         ' picStatus is placed from two values read off lblStatus plus a fixed
                         ' offset, so this must run after the label text is set.
                         ControlLeftSetter.Invoke(picStatus, ControlLeftReader.Invoke(lblStatus) + ControlWidthReader.Invoke(lblStatus) + ResourceReader.ReadInt32(15780))

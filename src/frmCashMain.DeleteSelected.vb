@@ -24,7 +24,7 @@ Partial Public Class frmCashMain
         Dim sql As String
         Dim cmd As OleDbCommand
         Dim parts As String()
-        If PanelRegistry.Invoke(CashGridView) = ResourceReader.ReadInt32(16332) Then Exit Sub
+        If ViewRowCountReader.Invoke(CashGridView) = ResourceReader.ReadInt32(16332) Then Exit Sub
         If AppFlags.IsQuietMode Then
             MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(16336), MessageBoxButtons), CType(ResourceReader.ReadInt32(16340), MessageBoxIcon))
             Exit Sub
@@ -45,7 +45,7 @@ Partial Public Class frmCashMain
             If ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(CashGridView, FocusedRowHandleReader.Invoke(CashGridView), CypressHolder.Invoke(UnitHolder.Invoke(CashGridView), StringTable2.GetString(27322))))) = ResourceReader.ReadInt32(16372) Then Exit Sub
             rowHandle = liste(idx)
             If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) <> ResourceReader.ReadInt32(16380) Then Continue For
-            recordId = ExpiryMonitor.Apply(GridViewCellValueReader.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
+            recordId = ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
             sql = InstanceHolder095.Apply(StringTable2.GetString(34316), SlotHolder009.Apply(recordId), StringTable2.GetString(34710))
             If RecordCountReader.Invoke(_dataBase, sql) = ResourceReader.ReadInt32(16384) Then
                 DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(32243), SlotHolder009.Apply(recordId))
@@ -83,7 +83,7 @@ Partial Public Class frmCashMain
                 ' The grid row goes only after its database statements have run, and the count
                 ' label is then rebuilt from the grid.
                 GridViewRowDeleter.Invoke(CashGridView, rowHandle)
-                ControlTextWriter.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(PanelRegistry.Invoke(CashGridView)), StringTable2.GetString(29550)))
+                ControlTextWriter.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(ViewRowCountReader.Invoke(CashGridView)), StringTable2.GetString(29550)))
                 ' This reads CountLabel's measures, so it must follow the text update above.
                 ControlLeftSetter.Invoke(CountSuffixLabel, ControlLeftReader.Invoke(CountLabel) + ControlWidthReader.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
             Else

@@ -100,7 +100,7 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub LoadCashData(sender As Object, e As EventArgs) Handles itemEdit.Click
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
         Else
             Try
                 _lastRecordCount = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(grvGrupoProduct, FocusedRowHandleReader.Invoke(grvGrupoProduct), CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27322)))))
@@ -111,7 +111,7 @@ Partial Public Class frmCashMain
                 ' The view is checked again after IsExported is set, and this second check can
                 ' still stop the detail form from opening.
                 DatabaseModule.IsExported = ResourceReader.ReadInt32(15584) <> 0
-                If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15588) Then
+                If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15588) Then
                     Return
                 End If
                 ' These values apply only while ShowCashDetail runs; both flags are assigned again
@@ -136,7 +136,7 @@ Partial Public Class frmCashMain
       Or EmptyStringCheck.InvokeStatic(SelfHolder042.InvokeStatic(Holder045.Invoke(txtobser))) = ResourceReader.ReadInt32(15616) Then
         Else
             If InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(15620) Then
-                LoginValidator.Invoke(e, ResourceReader.ReadInt32(15624) <> 0)
+                KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(15624) <> 0)
                 ' The text is rewritten before the grid reload, with the matched substrings
                 ' replaced by empty strings.
                 SlotHolder075.Invoke(txtobser, TextReplacer.Invoke(TextReplacer.Invoke(FiscalYearHolder.InvokeStatic(SelfHolder042.InvokeStatic(Holder045.Invoke(txtobser)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(15628), ResourceReader.ReadInt32(15632), ResourceReader.ReadInt32(15636)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))

@@ -11,12 +11,12 @@ Partial Public Class frmCashToInvoice
         Dim answer As Byte
         ' The same view check runs again after confirmation; when it matches, nothing in this
         ' method runs.
-        Dim condition As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18388)
+        Dim condition As Boolean = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18388)
         If condition Then
         Else
             ' Read from the row and column picked by index 18392 and converted to Long, so a
             ' fractional value is not kept as read.
-            _lastCashAmount = Support.ExpiryMonitor.Call(Support.GridViewCellValueReader.Invoke(SplitsView, Support.SelectedRowHandlesReader.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18392)), Support.StringTable2.GetString(27322)))
+            _lastCashAmount = Support.ValueToLongConverter.Invoke(Support.GridViewCellValueReader.Invoke(SplitsView, Support.SelectedRowHandlesReader.Invoke(SplitsView)(Support.ConstantTable.ReadInt32(18392)), Support.StringTable2.GetString(27322)))
             ' Stops before any prompt when the amount fails either test, so no bill number is read
             ' and no flags are touched.
             condition = Support.NothingChecker.Call(_lastCashAmount) Or (If(_lastCashAmount > Support.ConstantTable.ReadInt32(18396), 1, 0) = Support.ConstantTable.ReadInt32(18400))
@@ -31,7 +31,7 @@ Partial Public Class frmCashToInvoice
             If condition Then
                 ' Checked again after the prompt, so the module flags are left unchanged if the
                 ' view state changed while the dialog was open.
-                If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18424) Then
+                If Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18424) Then
                     Exit Sub
                 End If
                 ' All three module flags are set before the detail screen opens, so that screen
@@ -77,7 +77,7 @@ Partial Public Class frmCashToInvoice
     Private Sub ConvertCashToInvoiceFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddByCash.Click
         ' Same view check as the conversion itself, so a menu click on an empty state does
         ' nothing.
-        If Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
+        If Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
         Else
             ConvertCashToInvoice(Support.ObjectValueGetter.Call(sender), e)
         End If
@@ -91,7 +91,7 @@ Partial Public Class frmCashToInvoice
             ' Only one key character triggers the filter; other keys pass through untouched.
             condition = Support.InstanceHolder023.Invoke(e) = Support.ConstantTable.ReadInt32(18484)
             If condition Then
-                Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(18488) <> 0)
+                Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(18488) <> 0)
                 ' Each removal is written back to the box, so the next line works on the already
                 ' shortened text.
                 Support.SlotHolder075.Invoke(txtSearch, Support.FiscalYearHolder.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch)), Support.StringTable2.GetString(232), "", Support.ConstantTable.ReadInt32(18492), Support.ConstantTable.ReadInt32(18496), CType(Support.ConstantTable.ReadInt32(18500), CompareMethod)))
@@ -113,7 +113,7 @@ Partial Public Class frmCashToInvoice
     End Sub
 
     Private Sub ConfigureGroupFooterSummary(ByVal sender As Object, ByVal e As EventArgs) Handles chkGroupFooter.CheckedChanged
-        If Support.PanelRegistry.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18544) Then
+        If Support.ViewRowCountReader.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18544) Then
         Else
             Support.GridRefresher.Invoke(SplitsView)
             ' Runs on the same summary collection that receives new items below, before anything
@@ -127,7 +127,7 @@ Partial Public Class frmCashToInvoice
     End Sub
 
     Private Sub ConfigureDetailFooterSummary(ByVal sender As Object, ByVal e As EventArgs) Handles chkDetailFooter.CheckedChanged
-        If Support.PanelRegistry.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18560) Then
+        If Support.ViewRowCountReader.Invoke(SplitsView) = Support.ConstantTable.ReadInt32(18560) Then
         Else
             Support.GridRefresher.Invoke(SplitsView)
             Support.ListClearer.Invoke(Support.GroupSummaryGetter.Invoke(SplitsView))

@@ -46,74 +46,74 @@ Partial Public Class frmCompanySetup
     ''' </summary>
     Private Sub OnFirstFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31760) Then
-            Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31764) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(31764) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnSecondFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31768) Then
-            Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31772) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(31772) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnThirdFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31776) Then
-            Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31780) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(31780) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnFourthFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31784) Then
-            Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31788) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(31788) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             ' This field and the eighth use IsSignedDigitCode; the other six use IsWeekendDay.
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnFifthFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31792) Then
-            Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31796) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(31796) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnSixthFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31800) Then
-            Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31804) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(31804) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnSeventhFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31808) Then
-            Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31812) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(31812) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub OnEighthFieldKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ResourceReader.ReadInt32(31816) Then
-            Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(31820) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(31820) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 #End Region ' Key Part

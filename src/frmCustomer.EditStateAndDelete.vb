@@ -96,14 +96,14 @@ Partial Public Class frmCustomer
         Dim ex As Exception
 
         ' Nothing happens unless the grid check passes.
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomer))) = ConstantTable.GetValue(38992) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomer))) = ConstantTable.GetValue(38992) Then
         Else
             ' Rows whose value in this column equals the configured value are never deleted.
-            If ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(38996)), StringTable2.GetString(14184))) = ConstantTable.GetValue(39000) Then
+            If ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(38996)), StringTable2.GetString(14184))) = ConstantTable.GetValue(39000) Then
                 Exit Sub
             End If
             Holder043.Invoke(grdCustomer)
-            lngCoId = ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(39004)), StringTable2.GetString(14184)))
+            lngCoId = ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(39004)), StringTable2.GetString(14184)))
             sCoName = SharedHolder062.Execute(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(39008)), StringTable2.GetString(27406)))
             cmd = InstanceHolder095.Execute(StringTable2.GetString(73415), SlotHolder009.Execute(lngCoId), StringTable2.GetString(73809))
             ' Only the two usage checks are inside Try. A failure there reports the error and
@@ -147,7 +147,7 @@ Partial Public Class frmCustomer
     End Sub
 
     Private Sub StartEditing(sender As Object, e As EventArgs) Handles cmdDelete.Click
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomer))) = ConstantTable.GetValue(39072) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomer))) = ConstantTable.GetValue(39072) Then
         Else
             Holder043.Invoke(grdCustomer)
             ' The handler runs before the controls switch to the editing state.

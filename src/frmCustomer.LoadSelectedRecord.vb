@@ -12,9 +12,9 @@ Partial Public Class frmCustomer
         Dim iRowHandle As Integer
         Dim dtCustomer As DataTable
 
-        Dim bCheck As Boolean = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomers))) = ResourceReader.ReadInt32(37020)
+        Dim bCheck As Boolean = ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomers))) = ResourceReader.ReadInt32(37020)
         If Not bCheck Then
-            lSelectedId = ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomers, SelectedRowHandlesReader.Invoke(gvCustomers)(ResourceReader.ReadInt32(37024)), StringTable2.GetString(14184)))
+            lSelectedId = ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(gvCustomers, SelectedRowHandlesReader.Invoke(gvCustomers)(ResourceReader.ReadInt32(37024)), StringTable2.GetString(14184)))
             ' Stops with no message when either test holds, so the notice and the loading
             ' below are reached only for a selected id that passes both.
             bCheck = NothingChecker.Execute(lSelectedId) Or (If(lSelectedId > ResourceReader.ReadInt32(37028), 1, 0) = ResourceReader.ReadInt32(37032))
@@ -34,7 +34,7 @@ Partial Public Class frmCustomer
                 Else
                     ' The row handle is read again and tested on its own, so this branch stops
                     ' before any query runs if the grid has no usable row.
-                    iRowHandle = PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomers)))
+                    iRowHandle = ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomers)))
                     bCheck = (If(iRowHandle > ResourceReader.ReadInt32(37048), 1, 0) = ResourceReader.ReadInt32(37052))
                     If bCheck Then
                         Exit Sub
@@ -42,7 +42,7 @@ Partial Public Class frmCustomer
 
                     ' The record id is kept in _customerId so it outlives this handler; the
                     ' query below is built from this field, not from the local lSelectedId.
-                    _customerId = ExpiryMonitor.Execute(GridViewCellValueReader.Invoke(gvCustomers, SelectedRowHandlesReader.Invoke(gvCustomers)(ResourceReader.ReadInt32(37056)), StringTable2.GetString(14184)))
+                    _customerId = ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(gvCustomers, SelectedRowHandlesReader.Invoke(gvCustomers)(ResourceReader.ReadInt32(37056)), StringTable2.GetString(14184)))
                     SetControlsEnabled(ResourceReader.ReadInt32(37060) <> 0)
 
                     DatabaseModule.SqlText = InstanceHolder095.Execute(StringTable2.GetString(67317), SlotHolder009.Execute(_customerId), StringTable2.GetString(68303))

@@ -8,7 +8,7 @@ Partial Public Class frmEmployee
         If Not result Then
             result = Support.InstanceHolder023.Invoke(e) = Support.ResourceReader.ReadInt32(42520)
             If result Then
-                Support.LoginValidator.Invoke(e, Support.ResourceReader.ReadInt32(42524) <> 0)
+                Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(42524) <> 0)
                 ' The three replacements are applied in turn, each to the text left by the one
                 ' before, and each swaps its match for an empty string.
                 Support.SlotHolder075.Invoke(txtSearch, Support.FiscalYearHolder.Run(Support.SelfHolder042.Run(Support.Holder045.Invoke(txtSearch)), Support.StringTable2.GetString(232), "", Support.ResourceReader.ReadInt32(42528), Support.ResourceReader.ReadInt32(42532), CType(Support.ResourceReader.ReadInt32(42536), CompareMethod)))

@@ -8,28 +8,28 @@ Partial Public Class frmEmployee
         ' shared string-table entry. Every other character gets its flag from IsWeekendDay on that
         ' same converted key.
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42928) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(42932) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(42932) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub CodeKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeNumber.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42936) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(42940) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(42940) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
     Private Sub NameKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeLastName.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(42944) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(42948) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(42948) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -69,7 +69,7 @@ Partial Public Class frmEmployee
         ' When the grid-view check matches the read value, nothing happens and the window stays
         ' open. Otherwise a value from the focused row is stored before closing, so code that
         ' reads DatabaseModule.UserName after the window shuts sees the chosen employee.
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
         Else
             DatabaseModule.UserName = SharedHolder062.Execute(GridViewCellValueReader.Invoke(gvEmployee, SelectedRowHandlesReader.Invoke(gvEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
             FormCloser.Invoke(Me)

@@ -114,7 +114,7 @@ Partial Public Class frmInvBillDetail
         Else
             lTest = InstanceHolder023.Execute(e) = ResourceReader.ReadInt32(49628)
             If lTest Then
-                LoginValidator.Execute(e, ResourceReader.ReadInt32(49632) <> 0)
+                KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(49632) <> 0)
                 ' Each pass rereads the box after the previous pass wrote to it, so the three
                 ' replacements apply in this order.
                 SlotHolder075.Execute(textBoxItmNumber, FiscalYearHolder.Invoke(SelfHolder042.Invoke(Holder045.Execute(textBoxItmNumber)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(49636), ResourceReader.ReadInt32(49640), ResourceReader.ReadInt32(49644)))

@@ -25,7 +25,7 @@ Partial Public Class frmInvBillMain
 
             ' The early exit comes after binding, so the grid keeps its data even when no
             ' summaries are added.
-            flag = PanelRegistry.Invoke(grdViewDetl) = ResourceReader.ReadInt32(53228)
+            flag = ViewRowCountReader.Invoke(grdViewDetl) = ResourceReader.ReadInt32(53228)
             If flag Then
                 Exit Sub
             End If

@@ -8,7 +8,7 @@ Partial Public Class frmInvoiceData
     ''' <summary>
     ''' Loads the rows between dateFrom and dateTo into gcInvoices, shows the outcome in
     ''' lblStatus, then sets column and view display options. Exceptions raised inside the Try
-    ''' go with their message to DebtRegister.Execute.
+    ''' go with their message to StyledMsgBoxShower.Execute.
     ''' </summary>
     Private Sub LoadInvoiceData(sender As System.Object, e As System.EventArgs) Handles btnSearchDate.Click
 
@@ -110,7 +110,7 @@ Partial Public Class frmInvoiceData
             ' Any failure inside the Try ends here, and the grid settings after the failing
             ' line are skipped. lblStatus keeps whatever it was last set to, which may be from
             ' an earlier load.
-            DebtRegister.Execute(ExceptionMessage.Invoke(ex), ResourceReader.ReadInt32(56972), NothingHolder.Payload)
+            StyledMsgBoxShower.Execute(ExceptionMessage.Invoke(ex), ResourceReader.ReadInt32(56972), NothingHolder.Payload)
         End Try
     End Sub
 

@@ -37,7 +37,7 @@ Partial Public Class frmInvoiceData
     End Sub
 
     Private Sub ForwardEvent(ByVal sender As Object, ByVal e As EventArgs) Handles grid.DoubleClick
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdInvoices))) = ConstantTable.ReadInt32(56596) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdInvoices))) = ConstantTable.ReadInt32(56596) Then
         Else
             OnDetailButtonClick(ObjectValueGetter.Call(sender), e)
         End If
@@ -48,7 +48,7 @@ Partial Public Class frmInvoiceData
         If SlotHolder106.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch)), "", ConstantTable.ReadInt32(56600) <> 0) = ConstantTable.ReadInt32(56604) Or EmptyStringCheck.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch))) = ConstantTable.ReadInt32(56608) Then
         Else
             If InstanceHolder023.Invoke(e) = ConstantTable.ReadInt32(56612) Then
-                LoginValidator.Invoke(e, ConstantTable.ReadInt32(56616) <> 0)
+                KeyPressHandledSetter.Invoke(e, ConstantTable.ReadInt32(56616) <> 0)
                 ' Each replacement reads the box's current text, so the three run in sequence on
                 ' each other's result; reordering them can change the outcome.
                 SlotHolder075.Invoke(txtSearch, FiscalYearHolder.Call(SelfHolder042.Call(Holder045.Invoke(txtSearch)), StringTable2.GetString(232), "", ConstantTable.ReadInt32(56620), ConstantTable.ReadInt32(56624), CType(ConstantTable.ReadInt32(56628), CompareMethod)))
@@ -87,7 +87,7 @@ Partial Public Class frmInvoiceData
             FormRefresher.Invoke(Me)
             ' This exit comes after binding, so the data is shown even when no summaries are
             ' built.
-            If PanelRegistry.Invoke(gvInvoices) = ConstantTable.ReadInt32(56692) Then
+            If ViewRowCountReader.Invoke(gvInvoices) = ConstantTable.ReadInt32(56692) Then
                 Exit Sub
             End If
             GridRefresher.Invoke(gvInvoices)

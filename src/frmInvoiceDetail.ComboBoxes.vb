@@ -33,7 +33,7 @@ Partial Public Class frmInvoiceDetail
         DropDownStyleSetter.Invoke(_cmbCustomer, ResourceReader.ReadInt32(72684))
         SizeSetter.Execute(holderSize, ResourceReader.ReadInt32(72688), ResourceReader.ReadInt32(72692))
         ControlSizeSetter.Invoke(_cmbCustomer, holderSize)
-        LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(PlaceHolderControlGetter.Invoke(toolHolder)), _cmbCustomer)
+        ChildControlAdder.Invoke(ControlCollectionGetter.Invoke(PlaceHolderControlGetter.Invoke(toolHolder)), _cmbCustomer)
         ToolIdSetter.Invoke(toolHolder, ResourceReader.ReadInt32(72696))
         ToolbarToolInserter.Invoke(ViewerToolsReader.Invoke(ViewerToolbarGetter.Invoke(_viewerOne)), ResourceReader.ReadInt32(72700), toolHolder)
     End Sub
@@ -55,7 +55,7 @@ Partial Public Class frmInvoiceDetail
         DropDownStyleSetter.Invoke(_modeComboBox, ResourceReader.ReadInt32(72716))
         SizeSetter.Execute(holderSize, ResourceReader.ReadInt32(72720), ResourceReader.ReadInt32(72724))
         ControlSizeSetter.Invoke(_modeComboBox, holderSize)
-        LicenseChecker2.Invoke(ControlCollectionGetter.Invoke(PlaceHolderControlGetter.Invoke(toolHolder)), _modeComboBox)
+        ChildControlAdder.Invoke(ControlCollectionGetter.Invoke(PlaceHolderControlGetter.Invoke(toolHolder)), _modeComboBox)
         ToolIdSetter.Invoke(toolHolder, ResourceReader.ReadInt32(72728))
         ToolbarToolInserter.Invoke(ViewerToolsReader.Invoke(ViewerToolbarGetter.Invoke(_viewerOne)), ResourceReader.ReadInt32(72732), toolHolder)
     End Sub
@@ -126,12 +126,12 @@ Partial Public Class frmInvoiceDetail
     Private Sub HandlePrimaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _customerIdTextBox.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72796) Then
             ' Every key handler that matches its key calls SlotHolder130 with the same string id.
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(72800) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(72800) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
             ' For all other characters, the flag comes from the typed character instead of a fixed
             ' value.
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -151,10 +151,10 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub HandleSecondaryKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _invoiceIdTextBox.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(72820) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(72824) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(72824) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 

@@ -7,10 +7,10 @@ Partial Class frmInvoiceDetail
     ''' </summary>
     Private Sub ValidateEnterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _discountPercentTextBox.KeyPress
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71360) Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71364) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71364) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71368) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71368) <> 0)
         End If
     End Sub
 
@@ -32,16 +32,16 @@ Partial Class frmInvoiceDetail
         End If
         Dim c As Boolean = (h And &HFF) <> 0
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71388) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71388) <> 0)
         Else
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71392) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71392) <> 0)
         End If
         c = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71396)
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71400) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71400) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsWeekendDay(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -56,12 +56,12 @@ Partial Class frmInvoiceDetail
 
     Private Sub HandleEnterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _telephoneTextBox.KeyPress
         If Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71412) Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71416) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71416) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             ' Runs only for keys other than the matched one, so the flag set above is left in place,
             ' as in the sibling handler.
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71420) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71420) <> 0)
         End If
     End Sub
 
@@ -73,18 +73,18 @@ Partial Class frmInvoiceDetail
     Private Sub FilterAmountKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAmount.KeyPress
         Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71424)
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71428) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71428) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             ' The checkbox state is compared as 0 or 1 against the table value. When it matches,
             ' the key gets a fixed flag and no text check is made.
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71432)
             If c Then
-                Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71436) <> 0)
+                Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71436) <> 0)
             Else
                 ' The current amount text is passed with the key, so whether a key is accepted
                 ' depends on what has already been typed.
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtAmount)))
+                Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtAmount)))
             End If
         End If
     End Sub
@@ -92,14 +92,14 @@ Partial Class frmInvoiceDetail
     Private Sub FilterQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtReturns.KeyPress
         Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71440)
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71444) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71444) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71448)
             If c Then
-                Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71452) <> 0)
+                Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71452) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_quantityTextBox)))
+                Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_quantityTextBox)))
             End If
         End If
     End Sub
@@ -107,14 +107,14 @@ Partial Class frmInvoiceDetail
     Private Sub FilterPriceKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPrice.KeyPress
         Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71456)
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71460) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71460) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71464)
             If c Then
-                Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71468) <> 0)
+                Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71468) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtPrice)))
+                Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtPrice)))
             End If
         End If
     End Sub
@@ -122,14 +122,14 @@ Partial Class frmInvoiceDetail
     Private Sub FilterDiscountKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _discountTextBox.KeyPress
         Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71472)
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71476) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71476) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71480)
             If c Then
-                Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71484) <> 0)
+                Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71484) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_discountTextBox)))
+                Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_discountTextBox)))
             End If
         End If
     End Sub
@@ -137,14 +137,14 @@ Partial Class frmInvoiceDetail
     Private Sub FilterTaxKeyPress2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _vatTextBox.KeyPress
         Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71488)
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71492) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71492) <> 0)
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))
         Else
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71496)
             If c Then
-                Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71500) <> 0)
+                Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71500) <> 0)
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_vatTextBox)))
+                Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(_vatTextBox)))
             End If
         End If
     End Sub
@@ -164,7 +164,7 @@ Partial Class frmInvoiceDetail
     Private Sub HandleItemCodeKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemCode.KeyPress
         Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71520)
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71524) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71524) <> 0)
             ' Same two-test check as ValidateItemCode, with both operands always evaluated. Keep
             ' the two in step when either changes.
             c = Support.SlotHolder106.Run(Support.Holder045.Invoke(txtItemCode), "", Support.ConstantTable.ReadInt32(71528) <> 0) = Support.ConstantTable.ReadInt32(71532) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(txtItemCode)) = Support.ConstantTable.ReadInt32(71536)
@@ -183,9 +183,9 @@ Partial Class frmInvoiceDetail
             ' current item code text.
             c = If(Support.ReceiptHolder.Invoke(cboUnit) > Support.ConstantTable.ReadInt32(71548), 1, 0) = Support.ConstantTable.ReadInt32(71552)
             If c Then
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+                Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
             Else
-                Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtItemCode)))
+                Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsDelimitedMatch(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)), Support.Holder045.Invoke(txtItemCode)))
             End If
         End If
     End Sub
@@ -197,7 +197,7 @@ Partial Class frmInvoiceDetail
     Private Sub HandleQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _quantityTextBox.KeyPress
         Dim c As Boolean = Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e)) = Support.ConstantTable.ReadInt32(71556)
         If c Then
-            Support.LoginValidator.Invoke(e, Support.ConstantTable.ReadInt32(71560) <> 0)
+            Support.KeyPressHandledSetter.Invoke(e, Support.ConstantTable.ReadInt32(71560) <> 0)
             c = Support.SlotHolder106.Run(Support.Holder045.Invoke(_quantityTextBox), "", Support.ConstantTable.ReadInt32(71564) <> 0) = Support.ConstantTable.ReadInt32(71568) Or Support.TextLengthReader.Invoke(Support.Holder045.Invoke(_quantityTextBox)) = Support.ConstantTable.ReadInt32(71572)
             If c Then Support.SlotHolder075.Invoke(_quantityTextBox, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71576)))
             ' As with the item code, the rewrite follows the default, so an empty quantity that
@@ -209,7 +209,7 @@ Partial Class frmInvoiceDetail
         Else
             ' Other keys are checked by the character alone, without the current quantity text,
             ' unlike the amount-style filters above.
-            Support.LoginValidator.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
+            Support.KeyPressHandledSetter.Invoke(e, Support.StringDateHelpers.IsSignedDigitCode(Support.KeyCharCodeReader.Invoke(Support.InstanceHolder023.Invoke(e))))
         End If
     End Sub
 

@@ -61,10 +61,10 @@ Partial Public Class frmInvoiceDetail
     ''' </summary>
     Private Sub ValidateNumericKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFirstAmount.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(72960) Then
-            LoginValidator.Apply(e, ResourceReader.ReadInt32(72964) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(72964) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
         End If
     End Sub
 
@@ -174,28 +174,28 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub ValidateDecimalKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSecondAmount.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73072) Then
-            LoginValidator.Apply(e, ResourceReader.ReadInt32(73076) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(73076) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
         End If
     End Sub
 
     Private Sub ValidateIntegerKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTermDays.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73080) Then
-            LoginValidator.Apply(e, ResourceReader.ReadInt32(73084) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(73084) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
         End If
     End Sub
 
     Private Sub ValidateSignedKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRoundOff.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e)) = ResourceReader.ReadInt32(73088) Then
-            LoginValidator.Apply(e, ResourceReader.ReadInt32(73092) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(73092) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Apply(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Apply(e))))
         End If
     End Sub
 

@@ -54,7 +54,7 @@ Partial Public Class frmInvoiceDetail
             SlotHolder075.Execute(txtProductCode, FiscalYearHolder.Invoke(SelfHolder042.Invoke(Holder045.Execute(txtProductCode)), StringTable2.GetString(10647), "", ResourceReader.ReadInt32(68408), ResourceReader.ReadInt32(68412), ResourceReader.ReadInt32(68416)))
             SlotHolder075.Execute(txtProductCode, FiscalYearHolder.Invoke(SelfHolder042.Invoke(Holder045.Execute(txtProductCode)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(68420), ResourceReader.ReadInt32(68424), ResourceReader.ReadInt32(68428)))
             If InstanceHolder023.Execute(e) = ResourceReader.ReadInt32(68432) Then
-                LoginValidator.Execute(e, ResourceReader.ReadInt32(68436) <> 0)
+                KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(68436) <> 0)
                 If SaveInvoiceDetail(Holder045.Execute(txtProductCode)) Then
                     TextResetter.Invoke(txtProductCode)
                 Else

@@ -21,11 +21,11 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub HandleKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSelection.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(73336) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(73340) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(73340) <> 0)
             SlotHolder130.Invoke(StringTable2.GetString(11733))
         Else
             ' Every other character gets its flag from IsWeekendDay on that same character.
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 

@@ -19,7 +19,7 @@ Partial Public Class frmInvoiceMain
 
             ' This returns after binding and column setup, so the grid keeps its data but gets no
             ' sorting, grouping or summaries from the steps below.
-            If PanelRegistry.Invoke(gridViewInvMain) = ResourceReader.ReadInt32(77848) Then
+            If ViewRowCountReader.Invoke(gridViewInvMain) = ResourceReader.ReadInt32(77848) Then
                 Return
             End If
 
@@ -61,14 +61,14 @@ Partial Public Class frmInvoiceMain
     Private Sub SaveAndOpenExportedFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemExportXLS.Click, itemExportHTML.Click
         Dim SaveFD As SaveFileDialog
 
-        If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77884) Then
+        If ViewRowCountReader.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77884) Then
             Try
                 SaveFD = SaveFileDialogFactory.Execute()
                 ' The progress panel is switched here and switched back after the Try block, so a
                 ' caught exception still restores it.
                 EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77888) <> 0)
 
-                If PanelRegistry.Invoke(gridViewInvMain) < ResourceReader.ReadInt32(77892) Then
+                If ViewRowCountReader.Invoke(gridViewInvMain) < ResourceReader.ReadInt32(77892) Then
                     FileDialogFilterSetter.Invoke(SaveFD, StringTable2.GetString(33764))
                 Else
                     FileDialogFilterSetter.Invoke(SaveFD, StringTable2.GetString(33835))
@@ -109,7 +109,7 @@ Partial Public Class frmInvoiceMain
         Dim Rpt As PrintableComponentLink
         Dim PrintSys As PrintingSystem
 
-        If PanelRegistry.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77928) Then
+        If ViewRowCountReader.Invoke(gridViewInvMain) <> ResourceReader.ReadInt32(77928) Then
             EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77932) <> 0)
             Try
             SaveFD = SaveFileDialogFactory.Execute()

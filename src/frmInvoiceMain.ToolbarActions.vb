@@ -197,7 +197,7 @@ Partial Public Class frmInvoiceMain
     ''' </summary>
     Private Sub LoadInvoiceData(sender As Object, e As EventArgs) Handles btnEdit.Click, dgv.DoubleClick
         ' When the grid test matches the stored value, nothing is read and no flag changes.
-        Dim skip As Boolean = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76524)
+        Dim skip As Boolean = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76524)
         If skip Then
         Else
             Try
@@ -213,7 +213,7 @@ Partial Public Class frmInvoiceMain
                 Support.DatabaseModule.IsExported = Support.ResourceReader.ReadInt32(76536) <> 0
                 ' The same grid test as at the start runs again after IsExported is written; if it
                 ' matches now, the handler exits with IsExported already changed.
-                skip = Support.PanelRegistry.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76540)
+                skip = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76540)
                 If skip Then
                     Exit Sub
                 End If

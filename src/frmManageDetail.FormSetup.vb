@@ -120,7 +120,7 @@ Partial Public Class frmManageDetail
 
       ElseIf InstanceHolder023.Apply(e) = ResourceReader.ReadInt32(84948) Then
          ' The triggering key is dealt with here before the text is changed.
-         LoginValidator.Apply(e, ResourceReader.ReadInt32(84952) <> 0)
+         KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(84952) <> 0)
          ' Each of these three lines reads the current search text and writes back the result.
          ' Every removal therefore works on what the one before it left, and their order matters.
          SlotHolder075.Apply(txtSearch, FiscalYearHolder.Evaluate(SelfHolder042.Evaluate(Holder045.Apply(txtSearch)), StringTable2.GetString(232), "", ResourceReader.ReadInt32(84956), ResourceReader.ReadInt32(84960), CType(ResourceReader.ReadInt32(84964), CompareMethod)))

@@ -36,7 +36,7 @@ Partial Public Class frmQuotationMain
     End Sub
 
     Private Sub OnLoadQuotation(sender As Object, e As EventArgs) Handles QuotationGridView.DoubleClick
-        If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(resultGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(resultGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
         Try
             ' The value read from resultGridView is kept in _cachedTotal, and the checks that
             ' follow decide whether the detail opens.
@@ -48,7 +48,7 @@ Partial Public Class frmQuotationMain
             End If
             ' The view check from the top of the handler is made again after the value has been
             ' read.
-            If PanelRegistry.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(resultGrid))) = ConstantTable.ReadInt32(106604) Then
+            If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(resultGrid))) = ConstantTable.ReadInt32(106604) Then
                 Exit Sub
             End If
             ' If ShowQuotationDetail throws, the Catch sets these three flags to the values used
@@ -71,7 +71,7 @@ Partial Public Class frmQuotationMain
     Private Sub OnQuantityKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
         If SlotHolder106.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit)), "", ConstantTable.ReadInt32(106632) <> 0) = ConstantTable.ReadInt32(106636) Or EmptyStringCheck.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit))) = ConstantTable.ReadInt32(106640) Then Exit Sub
         If InstanceHolder023.Invoke(e) = ConstantTable.ReadInt32(106644) Then
-            LoginValidator.Invoke(e, ConstantTable.ReadInt32(106648) <> 0)
+            KeyPressHandledSetter.Invoke(e, ConstantTable.ReadInt32(106648) <> 0)
             ' The search text goes through three substitutions with an empty string before the
             ' list is rebuilt from it.
             SlotHolder075.Invoke(searchTextEdit, TextReplacer.Invoke(TextReplacer.Invoke(FiscalYearHolder.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit)), StringTable2.GetString(232), "", ConstantTable.ReadInt32(106652), ConstantTable.ReadInt32(106656), CType(ConstantTable.ReadInt32(106660), CompareMethod)), StringTable2.GetString(10647), ""), StringTable2.GetString(10650), ""))
@@ -121,7 +121,7 @@ Partial Public Class frmQuotationMain
         ' Here columns are configured before binding, the reverse of the other handlers.
         GridBinder.Invoke(resultGrid, BuildQuotationTable(CByte(ConstantTable.ReadInt32(106724))))
         ' Leaving here keeps the new table bound, but with no group summaries built.
-        If PanelRegistry.Invoke(resultGridView) = ConstantTable.ReadInt32(106728) Then
+        If ViewRowCountReader.Invoke(resultGridView) = ConstantTable.ReadInt32(106728) Then
             Exit Sub
         End If
         BuildGroupSummaries()

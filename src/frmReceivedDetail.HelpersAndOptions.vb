@@ -151,46 +151,46 @@ Partial Public Class frmReceivedDetail
     ''' </summary>
     Private Sub OnKeyPressAmount(sender As Object, e As KeyPressEventArgs) Handles txtReceiveValue.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119840) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119844) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119844) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119848) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119848) <> 0)
         End If
     End Sub
 
     Private Sub OnKeyPressQuantity(sender As Object, e As KeyPressEventArgs) Handles txtQty.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119852) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119856) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119856) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119860) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119860) <> 0)
         End If
     End Sub
 
     Private Sub OnKeyPressRate(sender As Object, e As KeyPressEventArgs) Handles txtReceivedRate.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119864) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119868) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119868) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119872) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119872) <> 0)
         End If
     End Sub
 
     Private Sub OnKeyPressTotal(sender As Object, e As KeyPressEventArgs) Handles txtNetTotal.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119876) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119880) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119880) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119884) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119884) <> 0)
         End If
     End Sub
 
     Private Sub OnKeyPressTax(sender As Object, e As KeyPressEventArgs) Handles txtVatRate.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(119888) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119892) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119892) <> 0)
             SlotHolder130.Apply(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(119896) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(119896) <> 0)
         End If
     End Sub
 

@@ -63,17 +63,17 @@ Partial Public Class frmReceivedDetail
 #Region "Key Events"
 
     ''' <summary>
-    ''' LoginValidator is called for every key press, either with the configured value or with the
+    ''' KeyPressHandledSetter is called for every key press, either with the configured value or with the
     ''' result for that character.
     ''' </summary>
     Private Sub OnKeyPressDigitsOnly(sender As Object, e As KeyPressEventArgs) Handles txtReceivedID.KeyPress
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120136) Then
             ' SlotHolder130 runs only when the configured character matches. The same pattern
             ' repeats in the other key handlers.
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(120140) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(120140) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -93,10 +93,10 @@ Partial Public Class frmReceivedDetail
 
     Private Sub OnKeyPressDecimal(sender As Object, e As KeyPressEventArgs)
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120160) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(120164) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(120164) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 
@@ -230,10 +230,10 @@ Partial Public Class frmReceivedDetail
 
     Private Sub OnKeyPressPositiveInteger(sender As Object, e As KeyPressEventArgs)
         If KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e)) = ResourceReader.ReadInt32(120292) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(120296) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(120296) <> 0)
             SlotHolder130.Execute(StringTable2.GetString(11733))
         Else
-            LoginValidator.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
+            KeyPressHandledSetter.Invoke(e, StringDateHelpers.IsWeekendDay(KeyCharCodeReader.Invoke(InstanceHolder023.Invoke(e))))
         End If
     End Sub
 

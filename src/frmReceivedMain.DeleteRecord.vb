@@ -12,7 +12,7 @@ Partial Public Class frmReceivedMain
         Dim cmd As OleDbCommand, SqlParts() As String
         ' Leaves at once when the grid's row count equals the stored value, before any row is
         ' read.
-        If PanelRegistry.Invoke(gvReceived) = ResourceReader.ReadInt32(123536) Then Exit Sub
+        If ViewRowCountReader.Invoke(gvReceived) = ResourceReader.ReadInt32(123536) Then Exit Sub
         If AppFlags.IsQuietMode Then
             MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), ResourceReader.ReadInt32(123540), ResourceReader.ReadInt32(123544)) : Exit Sub
         End If
@@ -70,7 +70,7 @@ Partial Public Class frmReceivedMain
                     ModalDialogShower.Invoke(ReportContext.ActiveDocument.ReceiptForm)
                 End If
                 GridViewRowDeleter.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived))
-                ControlTextWriter.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(PanelRegistry.Invoke(gvReceived)), StringTable2.GetString(29550)))
+                ControlTextWriter.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(ViewRowCountReader.Invoke(gvReceived)), StringTable2.GetString(29550)))
                 ' lblCountTail is placed from two measures of lblCount plus a fixed offset, so it
                 ' moves when the count text changes.
                 ControlLeftSetter.Invoke(lblCountTail, ControlLeftReader.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(123616))

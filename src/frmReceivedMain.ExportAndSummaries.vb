@@ -20,7 +20,7 @@ Partial Public Class frmReceivedMain
             InitializeColumns()
             ' Leaves before any column setting or summary is applied. The grid stays bound, but
             ' has no summaries.
-            skip = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124356)
+            skip = ViewRowCountReader.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124356)
             If skip Then
                 Exit Sub
             End If
@@ -62,13 +62,13 @@ Partial Public Class frmReceivedMain
         Dim saveDialog As SaveFileDialog
         ' The whole export is skipped when the view check equals the stored value. The
         ' EnabledStateSetter calls are skipped with it.
-        Dim skip As Boolean = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124392)
+        Dim skip As Boolean = ViewRowCountReader.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124392)
         If Not skip Then
             Try
                 saveDialog = SaveFileDialogFactory.Execute()
                 EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124396) <> 0)
                 ' The dialog filter depends on whether the view value is below a stored threshold.
-                skip = PanelRegistry.Invoke(Me.gvDetails) < ResourceReader.ReadInt32(124400)
+                skip = ViewRowCountReader.Invoke(Me.gvDetails) < ResourceReader.ReadInt32(124400)
                 If skip Then
                     FileDialogFilterSetter.Invoke(saveDialog, StringTable2.GetString(33764))
                 Else
@@ -107,7 +107,7 @@ Partial Public Class frmReceivedMain
         Dim saveDialog As SaveFileDialog
         Dim printLink As DevExpress.XtraPrinting.PrintableComponentLink
         Dim printSystem As DevExpress.XtraPrinting.PrintingSystem
-        Dim skip As Boolean = PanelRegistry.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124436)
+        Dim skip As Boolean = ViewRowCountReader.Invoke(Me.gvDetails) = ResourceReader.ReadInt32(124436)
         If Not skip Then
             EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124440) <> 0)
             Try

@@ -44,18 +44,18 @@ Partial Public Class frmReceivedMain
         ' column on only one side breaks the lookup for that field.
         _receivedTable = DataTableFactory.Invoke()
 
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27341), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), TypeFromHandleResolver.Call(DateTimeRef.GetDateTimeTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(232424), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(8985), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9004), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(9027), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(18436), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32664), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(32714), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(137844), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(241398), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(27341), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(235954), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(235996), TypeFromHandleResolver.Call(DateTimeRef.GetDateTimeTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(232424), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(8985), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(9004), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(9027), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(18436), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(32664), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(32714), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(137844), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
 
         ' The positions written into values have to follow the order in which the columns are
         ' added above. The row is added by position, not by name.

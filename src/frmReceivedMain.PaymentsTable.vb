@@ -44,11 +44,11 @@ Partial Public Class frmReceivedMain
         _receivedTable = DataTableFactory.Invoke()
         ' The column name strings here must stay the same as the reader field names read
         ' below, in the same order as the rowValues slots.
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(241398), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235954), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(235996), TypeFromHandleResolver.Call(DateTimeRef.GetDateTimeTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(11681), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
-        DataColumnAdder.Invoke(LicenseChecker.Invoke(_receivedTable), StringTable2.GetString(27584), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(241398), TypeFromHandleResolver.Call(Int32Ref.GetInt32TypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(235954), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(235996), TypeFromHandleResolver.Call(DateTimeRef.GetDateTimeTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(11681), TypeFromHandleResolver.Call(StringRef.GetStringTypeHandle()))
+        DataColumnAdder.Invoke(DataTableColumnsGetter.Invoke(_receivedTable), StringTable2.GetString(27584), TypeFromHandleResolver.Call(DoubleRef.GetDoubleTypeHandle()))
 
         If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(124560) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
         DatabaseModule.Command = ConnectionCommandFactory.Invoke(DatabaseModule.SqlText, DatabaseModule.Connection)

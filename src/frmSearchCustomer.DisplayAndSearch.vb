@@ -133,7 +133,7 @@ Partial Public Class frmSearchCustomer
         Else
             result = InstanceHolder023.Run(e) = ResourceReader.ReadInt32(129068)
             If result Then
-                LoginValidator.Run(e, ResourceReader.ReadInt32(129072) <> 0)
+                KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(129072) <> 0)
                 ' The search text goes through three substitutions, each with an empty
                 ' replacement. The result is written back to txtSearch before the grid is
                 ' reloaded.
@@ -181,7 +181,7 @@ Partial Public Class frmSearchCustomer
     Private Sub HandleGroupChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' When this test on the grid's main view holds, the handler does nothing and the form
         ' stays open.
-        If PanelRegistry.Run(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(GridControl1))) = ResourceReader.ReadInt32(129120) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(GridControl1))) = ResourceReader.ReadInt32(129120) Then
         Else
             ' The chosen value is written to the shared DatabaseModule.UserName before the form
             ' closes. HandleCloseClick closes without writing it, so closing that way leaves the

@@ -14,7 +14,7 @@ Partial Public Class frmSearchData
                 LoadSearchResults(Support.ResourceReader.ReadInt32(129888) <> 0)
                 ' Only the confirming key is marked handled. Other keys reach the box as
                 ' usual.
-                Support.LoginValidator.Execute(e, Support.ResourceReader.ReadInt32(129892) <> 0)
+                Support.KeyPressHandledSetter.Invoke(e, Support.ResourceReader.ReadInt32(129892) <> 0)
             End If
         End If
     End Sub

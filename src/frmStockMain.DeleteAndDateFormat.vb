@@ -70,7 +70,7 @@ Partial Public Class frmStockMain
 
         ' The Then branch is empty, so all work runs only when the grid check does not match the
         ' read value.
-        If If(PanelRegistry.Run(Me.StockGridView) > ResourceReader.ReadInt32(136528), 1, 0) = ResourceReader.ReadInt32(136532) Then
+        If If(ViewRowCountReader.Invoke(Me.StockGridView) > ResourceReader.ReadInt32(136528), 1, 0) = ResourceReader.ReadInt32(136532) Then
         Else
             ' In quiet mode only a message is shown and nothing is deleted.
             If AppFlags.IsQuietMode Then
@@ -80,7 +80,7 @@ Partial Public Class frmStockMain
             Else
                 ' If the focused row's id matches this value, the handler exits before touching
                 ' the grid or database.
-                If ExpiryMonitor.Invoke(GridViewCellValueReader.Invoke(Me.StockGridView, SelectedRowHandlesReader.Invoke(Me.StockGridView)(ResourceReader.ReadInt32(136544)), StringTable2.GetString(241398))) = ResourceReader.ReadInt32(136548) Then
+                If ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(Me.StockGridView, SelectedRowHandlesReader.Invoke(Me.StockGridView)(ResourceReader.ReadInt32(136544)), StringTable2.GetString(241398))) = ResourceReader.ReadInt32(136548) Then
                     Return
                 End If
 
@@ -88,7 +88,7 @@ Partial Public Class frmStockMain
 
                 ' The id is read again after Holder043.Run on the grid control, so that later
                 ' value is the one deleted.
-                itemId = ExpiryMonitor.Invoke(GridViewCellValueReader.Invoke(Me.StockGridView, SelectedRowHandlesReader.Invoke(Me.StockGridView)(ResourceReader.ReadInt32(136552)), StringTable2.GetString(241398)))
+                itemId = ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(Me.StockGridView, SelectedRowHandlesReader.Invoke(Me.StockGridView)(ResourceReader.ReadInt32(136552)), StringTable2.GetString(241398)))
 
                 itemName = SharedHolder062.Invoke(GridViewCellValueReader.Invoke(Me.StockGridView, SelectedRowHandlesReader.Invoke(Me.StockGridView)(ResourceReader.ReadInt32(136556)), StringTable2.GetString(235954)))
 

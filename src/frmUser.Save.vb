@@ -78,7 +78,7 @@ Partial Public Class frmUser
         SlotHolder075.Invoke(txtFilter, FiscalYearHolder.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), StringTable2.GetString(10650), "", ResourceReader.ReadInt32(144032), ResourceReader.ReadInt32(144036), CType(ResourceReader.ReadInt32(144040), CompareMethod)))
         If SlotHolder106.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter)), "", ResourceReader.ReadInt32(144044) <> 0) = ResourceReader.ReadInt32(144048) Or EmptyStringCheck.Run(SelfHolder042.Run(Holder045.Invoke(txtFilter))) = ResourceReader.ReadInt32(144052) Then
         ElseIf InstanceHolder023.Invoke(e) = ResourceReader.ReadInt32(144056) Then
-            LoginValidator.Invoke(e, ResourceReader.ReadInt32(144060) <> 0)
+            KeyPressHandledSetter.Invoke(e, ResourceReader.ReadInt32(144060) <> 0)
             PageLayout.Invoke(Holder41.Invoke(grdUsers))
             LoadUserList(ResourceReader.ReadInt32(144064) <> 0)
         End If

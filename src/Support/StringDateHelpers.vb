@@ -457,7 +457,7 @@ Namespace Global.Support
             Dim entrada_dia As Integer
             ' The dates are passed as (fecha2, fecha), the reverse of the parameter order.
             Dim resultado As TimeSpan = DateDifferenceCalculator.Invoke(fecha2, fecha)
-            entrada_dia = LicenseHolder.Invoke(resultado)
+            entrada_dia = TimeSpanDaysReader.Invoke(resultado)
             Return InstanceHolder095.Invoke(StringTable2.GetString(284101), SelfHolder007.Invoke(entrada_dia), StringTable2.GetString(284116))
         End Function
 

@@ -1,5 +1,5 @@
 Namespace Global.Support
-Friend NotInheritable Class LicenseChecker
+Friend NotInheritable Class DataTableColumnsGetter
     ''' <summary>
     ''' The table's columns.
     ''' </summary>

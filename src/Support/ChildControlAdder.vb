@@ -1,5 +1,5 @@
 Namespace Global.Support
-Friend NotInheritable Class LicenseChecker2
+Friend NotInheritable Class ChildControlAdder
     ''' <summary>
     ''' Adds the control to the collection of child controls.
     ''' </summary>

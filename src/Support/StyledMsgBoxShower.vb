@@ -1,5 +1,5 @@
 Namespace Global.Support
-Friend NotInheritable Class DebtRegister
+Friend NotInheritable Class StyledMsgBoxShower
     ''' <summary>
     ''' Shows the message in a message box with the given buttons and icon and title (MsgBox), as the
     ''' invoice list shows its load errors, and gives back the answer.

@@ -1,5 +1,5 @@
 Namespace Global.Support
-Friend NotInheritable Class LicenseHolder
+Friend NotInheritable Class TimeSpanDaysReader
     ''' <summary>
     ''' The whole days in a time span.
     ''' </summary>
