@@ -198,7 +198,7 @@ Partial Public Class frmEmployee
     ''' The window's procedures under the names its pieces call them by, each forwarding to the one
     ''' that does it.
     ''' </summary>
-    Private Sub SaveEmployee2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintEmployeeGrid(ByVal sender As System.Object, ByVal e As System.EventArgs)
         PrintGrid(sender, e)
     End Sub
 End Class

@@ -26,7 +26,7 @@ Partial Public Class frmEmployee
     ''' Builds the next employee number from the settings row of the active record, or clears it
     ''' when auto-numbering is off.
     ''' </summary>
-    Private Sub LoadEmployeeData(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAutoNumber.CheckedChanged
+    Private Sub BuildEmployeeNumber(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAutoNumber.CheckedChanged
         Dim digits As Byte
         Dim separator As String, numberPrefix As String, yearPart As String
         Dim table As DataTable
@@ -69,11 +69,11 @@ Partial Public Class frmEmployee
         Support.Holder043.Invoke(txtEmployeeNumber)
     End Sub
 
-    Private Sub SetupForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Support.FormCloser.Invoke(Me)
     End Sub
 
-    Private Sub SaveEmployee(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+    Private Sub AddEmployee(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim flag As Boolean = Support.AppFlags.IsQuietMode
         If flag Then
             Support.DatabaseModule.SqlText = Support.StringTable2.GetString(79833)
@@ -140,7 +140,7 @@ Partial Public Class frmEmployee
     End Sub
 
     ''' <summary>
-    ''' Repeats the control reset from SaveEmployee, but without the quiet-mode check and without
+    ''' Repeats the control reset from AddEmployee, but without the quiet-mode check and without
     ''' reloading the lists.
     ''' </summary>
     Private Sub ResetControlStates(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click

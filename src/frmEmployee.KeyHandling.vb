@@ -65,7 +65,7 @@ Partial Public Class frmEmployee
     Private Sub OnBlankKeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmployeeEmail.KeyPress
     End Sub
 
-    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs) Handles gridEmployee.DoubleClick
+    Private Sub SelectFocusedEmployee(sender As Object, e As EventArgs) Handles gridEmployee.DoubleClick
         ' When the grid-view check matches the read value, nothing happens and the window stays
         ' open. Otherwise a value from the focused row is stored before closing, so code that
         ' reads DatabaseModule.UserName after the window shuts sees the chosen employee.
@@ -76,7 +76,7 @@ Partial Public Class frmEmployee
         End If
     End Sub
 
-    Private Sub OnSaveClick(sender As Object, e As EventArgs) Handles btnFilter.Click
+    Private Sub OnFilterByDateClick(sender As Object, e As EventArgs) Handles btnFilter.Click
         ' This call runs before the initialization check, so it runs even when the grid is not
         ' loaded.
         ReportContext.ActiveDocument.Instance = My.Forms.frmCalendarEmployee

@@ -31,7 +31,7 @@ Partial Class frmEmployee
             ' The action runs only while its button is enabled, so a shortcut cannot reach an
             ' action the toolbar currently disallows.
             If NewButton.Enabled Then
-                Me.SaveEmployee(sender, e)
+                Me.AddEmployee(sender, e)
             End If
         ElseIf CInt(keyCode) = Support.ResourceReader.ReadInt32(41560) Then
             If EditButton.Enabled Then
@@ -48,13 +48,13 @@ Partial Class frmEmployee
             Me.ResetControlStates(sender, e)
         ElseIf CInt(keyCode) = Support.ResourceReader.ReadInt32(41576) Then
             If PrintButton.Enabled Then
-                Me.SaveEmployee2(sender, e)
+                Me.PrintEmployeeGrid(sender, e)
             End If
         ElseIf CInt(keyCode) = Support.ResourceReader.ReadInt32(41580) Then
             ' Export also needs the button to be visible. And does not short-circuit, so both
             ' properties are always read.
             If ExportButton.Visible And ExportButton.Enabled Then
-                Me.ConfigureGroupSummary(sender, e)
+                Me.SelectFocusedEmployee(sender, e)
             End If
         ElseIf CInt(keyCode) = Support.ResourceReader.ReadInt32(41584) Then
             If CloseButton.Enabled Then Me.Close()
