@@ -11,7 +11,7 @@ Partial Public Class frmCompanySetup
     ''' list. The resource indices set each part's slot, so they, not the order of these
     ''' assignments, fix the order in the label.
     ''' </summary>
-    Private Sub ConfirmSetupSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNFSDateFiscalYear.CheckedChanged
+    Private Sub OnNfsFiscalYearChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNFSDateFiscalYear.CheckedChanged
 
         Dim ln As Windows.Forms.Label = lblNFSDate
 
@@ -43,9 +43,9 @@ Partial Public Class frmCompanySetup
     End Sub
 
     ''' <summary>
-    ''' Writes lblNFSDate from the same controls as ConfirmSetupSummary and ShowTaxSummary.
+    ''' Writes lblNFSDate from the same controls as OnNfsFiscalYearChanged and OnNfsDateChanged.
     ''' </summary>
-    Private Sub ResetSetupSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNFSDateTime.CheckedChanged
+    Private Sub OnNfsTimeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNFSDateTime.CheckedChanged
 
         Dim ln As Windows.Forms.Label = lblNFSDate
 
@@ -62,7 +62,7 @@ Partial Public Class frmCompanySetup
     ''' The order is fixed here: separator, fiscal-year flag, time, then suffix. The chkNFSDate text
     ''' is not part of this preview.
     ''' </summary>
-    Private Sub ShowCompanyAddress(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbNFSDateSuffix.SelectedIndexChanged
+    Private Sub OnNfsSuffixChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbNFSDateSuffix.SelectedIndexChanged
 
         Dim ln As Windows.Forms.Label = lblNFSDate
         ln.Text = lblNFSDateSep.Text & GetCheckBoxFlagText(chkNFSDateFiscalYear) & _
@@ -103,7 +103,7 @@ Partial Public Class frmCompanySetup
     ''' <summary>
     ''' Builds the lblNISDate preview the same way from the NIS controls.
     ''' </summary>
-    Private Sub ShowBillingSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNISDateFiscalYear.CheckedChanged, chkNISDateTime.CheckedChanged, chkNISDate.CheckedChanged, cmbNISDateSuffix.SelectedIndexChanged
+    Private Sub RefreshNisDatePreview(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNISDateFiscalYear.CheckedChanged, chkNISDateTime.CheckedChanged, chkNISDate.CheckedChanged, cmbNISDateSuffix.SelectedIndexChanged
 
         Dim ln As Windows.Forms.Label = lblNISDate
 
@@ -119,7 +119,7 @@ Partial Public Class frmCompanySetup
     ''' <summary>
     ''' The time and date parts come from the Cashinvoice checkboxes.
     ''' </summary>
-    Private Sub ShowShippingSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCNINDateFiscalYear.CheckedChanged, chkCNINCashinvoiceDateTime.CheckedChanged, chkCNINCashinvoiceDate.CheckedChanged, cmbCNINDateSuffix.SelectedIndexChanged
+    Private Sub RefreshCninDatePreview(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCNINDateFiscalYear.CheckedChanged, chkCNINCashinvoiceDateTime.CheckedChanged, chkCNINCashinvoiceDate.CheckedChanged, cmbCNINDateSuffix.SelectedIndexChanged
 
         Dim ln As Windows.Forms.Label = lblCNINDate
 
@@ -132,7 +132,7 @@ Partial Public Class frmCompanySetup
         ln.Text = String.Concat(a)
     End Sub
 
-    Private Sub ShowContactSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDLDYDateFiscalYear.CheckedChanged, chkDLDYDateTime.CheckedChanged, chkDLDYDate.CheckedChanged, cmbDLDYDateSuffix.SelectedIndexChanged
+    Private Sub RefreshDldyDatePreview(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDLDYDateFiscalYear.CheckedChanged, chkDLDYDateTime.CheckedChanged, chkDLDYDate.CheckedChanged, cmbDLDYDateSuffix.SelectedIndexChanged
 
         Dim ln As Windows.Forms.Label = lblDLDYDate
 
@@ -145,7 +145,7 @@ Partial Public Class frmCompanySetup
         ln.Text = String.Concat(a)
     End Sub
 
-    Private Sub ShowTaxSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNFSDate.CheckedChanged
+    Private Sub OnNfsDateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkNFSDate.CheckedChanged
 
         Dim ln As Windows.Forms.Label = lblNFSDate
 

@@ -7,7 +7,7 @@ Partial Public Class frmCompanySetup
 #End Region ' Class Member
 
 #Region "Save Part"
-    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProvince.Click
+    Private Sub OnProvinceClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProvince.Click
         Support.DatabaseModule.Caption = Support.StringTable2.GetString(62543)
         Support.ModalDialogShower.Invoke(Support.ReportContext.ActiveDocument.Prompt)
         ' Lists are reloaded only when IsReaderOpen is true after the prompt. Otherwise the combo

@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmCompanySetup
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnSaveSettingsClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox15.TextChanged, CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, ComboBox1.SelectedIndexChanged
+    Private Sub RefreshInfoPreview(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox15.TextChanged, CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, ComboBox1.SelectedIndexChanged
         lblInfo.Text = TextBox15.Text & GetCheckBoxFlagText(CheckBox1) & GetCheckBoxAmountText(CheckBox2) & GetCheckBoxLabelText(CheckBox3) & GetComboItemText(ComboBox1)
     End Sub
 
