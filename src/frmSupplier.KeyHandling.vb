@@ -38,7 +38,7 @@ Partial Public Class frmSupplier
         End If
     End Sub
 
-    Private Sub OnSupplierDialogClosed(sender As Object, e As EventArgs) Handles btnProvince.Click
+    Private Sub OnProvinceClick(sender As Object, e As EventArgs) Handles btnProvince.Click
         DatabaseModule.Caption = StringTable2.GetString(62543)
         ' ShowDialog blocks, so the state list is reloaded only after the list window has closed.
         My.Forms.frmManageDetail.ShowDialog()
