@@ -1,7 +1,7 @@
 Partial Public Class frmUser
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OnUserEdited(sender As Object, e As System.EventArgs) Handles btnEdit.Click
+    Private Sub OnEditClick(sender As Object, e As System.EventArgs) Handles btnEdit.Click
         If GetCurrentRow(dgv1) Is Nothing Then Exit Sub
         ' Editing your own record is refused before any control changes.
         If GU("userid", GetCurrentRow(grdPrivilege)) = Support.RecordStore.Flags.UserId Then
@@ -31,7 +31,7 @@ Partial Public Class frmUser
         dgv1.Enabled = b
     End Sub
 
-    Private Sub OnFormIdle(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+    Private Sub OnFormDeactivate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Deactivate
 
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public Class frmUser
         End If
     End Sub
 
-    Private Sub OnFormAfterLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub OnFormActivated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
 
     End Sub
 End Class

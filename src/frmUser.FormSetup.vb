@@ -28,7 +28,7 @@ Partial Public Class frmUser
             Case CType(ResourceReader.ReadInt32(143360), Keys)
                 OnNewClick(sender, e)
             Case CType(ResourceReader.ReadInt32(143364), Keys)
-                OnUserEdited(sender, e)
+                OnEditClick(sender, e)
             ' A key matching this value does nothing, and no later case can match it.
             Case CType(ResourceReader.ReadInt32(143368), Keys)
             Case CType(ResourceReader.ReadInt32(143372), Keys)
