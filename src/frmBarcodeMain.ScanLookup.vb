@@ -115,7 +115,7 @@ Partial Public Class frmBarcodeMain
         Holder043.Invoke(Txt_ScanCode)
     End Sub
 
-    Private Sub HandleActionClick(sender As Object, e As EventArgs) Handles txtSearch.Enter
+    Private Sub OnSearchEnter(sender As Object, e As EventArgs) Handles txtSearch.Enter
         StringDateHelpers.ClearInputLanguages()
     End Sub
 
