@@ -67,20 +67,20 @@ Public Class frmCalendarEmployee
         Me.Close()
     End Sub
 
-    Private Sub DateEndPicker_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DateEndPicker.KeyDown
+    Private Sub DateEndPicker_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DateEndPicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' The Enter key is swallowed and replaced by Tab, moving focus to the next control.
             e.SuppressKeyPress = True
             SendKeys.Send("{tab}")
         End If
     End Sub
-    Private Sub DateBeginPicker_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DateBeginPicker.KeyDown
+    Private Sub DateBeginPicker_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DateBeginPicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             SendKeys.Send("{tab}")
         End If
     End Sub
-    Private Sub EmployeeCombo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles EmployeeCombo.KeyDown
+    Private Sub EmployeeCombo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles EmployeeCombo.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             SendKeys.Send("{tab}")
