@@ -104,7 +104,7 @@ Partial Public Class frmCashDetail
         StringDateHelpers.ClearInputLanguages()
     End Sub
 
-    Private Sub UpdateAmountDisplay(sender As Object, e As EventArgs) Handles txtRateNew.Leave
+    Private Sub ReplaceEmptyRateWithZero(sender As Object, e As EventArgs) Handles txtRateNew.Leave
         ' An empty rate, or one that parses to zero, is written back as "0".
         If (txtRateNew.Text = "") OrElse CDbl(txtRateNew.Text) = 0.0 Then txtRateNew.Text = CStr(0)
     End Sub
@@ -152,7 +152,7 @@ Partial Public Class frmCashDetail
         End If
     End Sub
 
-    Private Sub UpdateTotalDisplay(sender As Object, e As EventArgs) Handles txtQuantity.Leave
+    Private Sub ReplaceEmptyQuantityWithOne(sender As Object, e As EventArgs) Handles txtQuantity.Leave
         ' An empty or zero quantity is replaced with 1. For example, "" or "0.00" becomes "1".
         If (txtQuantity.Text = "") OrElse CDbl(txtQuantity.Text) = 0.0 Then txtQuantity.Text = CStr(1)
     End Sub
@@ -168,7 +168,7 @@ Partial Public Class frmCashDetail
         CalculateCashDetail()
     End Sub
 
-    Private Sub HandleAddClick2(sender As Object, e As EventArgs) Handles chkDetail.CheckedChanged
+    Private Sub HandleDetailCheckedChanged(sender As Object, e As EventArgs) Handles chkDetail.CheckedChanged
         If BoolConverter.Invoke(chkDetail) Then
             ColumnVisibilitySetter.Invoke(ColumnByNameGetter.Invoke(GridColumnsGetter.Invoke(dgItem), StringTable2.GetString(8985)), ResourceReader.ReadInt32(13116) <> 0)
         Else
