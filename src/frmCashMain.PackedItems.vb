@@ -42,7 +42,7 @@ Partial Public Class frmCashMain
         _cashTable = ExecSQLReturnDT(DatabaseModule.SqlText)
         Return _cashTable
     End Function
-    Private Sub OnConfirmClick(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub OnCancelClick(sender As Object, e As EventArgs) Handles btnCancel.Click
         Dim iResult = MessageBox.Show("Are you sure to Exit?", "Exit", _
                             MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' In preview mode the prompt still shows, but neither answer changes the bill.

@@ -6,7 +6,7 @@ Partial Public Class frmCashMain
     Inherits System.Windows.Forms.Form
 
     Public Sub GroupAllDataProduct()
-        ' The same refresh-then-clear pair opens RefreshAndSaveCash, so both paths start the view
+        ' The same refresh-then-clear pair opens ReloadCashItems, so both paths start the view
         ' from the same state before summaries are added.
         GridRefresher.Invoke(grvGrupoProduct)
         ListClearer.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct))
@@ -35,7 +35,7 @@ Partial Public Class frmCashMain
         GroupSummaryItemCreator.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct), ResourceReader.ReadInt32(15508), StringTable2.GetString(17092))
     End Sub
 
-    Private Sub HandleFormShown(sender As Object, e As EventArgs) Handles btnClose.Click
+    Private Sub OnCloseClick(sender As Object, e As EventArgs) Handles btnClose.Click
         FormCloser.Invoke(Me)
     End Sub
 
@@ -80,7 +80,7 @@ Partial Public Class frmCashMain
         ShowCashDetail()
     End Sub
 
-    Private Sub SaveAndClose(sender As Object, e As EventArgs) Handles btnRefresh.Click
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs) Handles btnRefresh.Click
         Try
             ' Each branch pairs a loader with its own column setup and layout call; keep them
             ' together, and keep this block in step with the identical one in
@@ -164,7 +164,7 @@ Partial Public Class frmCashMain
         End If
     End Sub
 
-    Private Sub RefreshAndSaveCash(sender As Object, e As EventArgs) Handles itemSave.Click
+    Private Sub ReloadCashItems(sender As Object, e As EventArgs) Handles itemSave.Click
         GridRefresher.Invoke(grvGrupoProduct)
         ListClearer.Invoke(GroupSummaryGetter.Invoke(grvGrupoProduct))
         ' This always loads the cash items path, whatever the state of chkGroup.
