@@ -81,7 +81,7 @@ Partial Public Class frmCashToInvoice
         Return _cashInvoiceTable
     End Function
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles btnExit.Click
+    Private Sub OnExitClick(sender As Object, e As EventArgs) Handles btnExit.Click
         Me.DialogResult = DialogResult.Cancel
     End Sub
 

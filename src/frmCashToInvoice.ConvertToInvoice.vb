@@ -83,7 +83,7 @@ Partial Public Class frmCashToInvoice
         End If
     End Sub
 
-    Private Sub FilterAmountKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
+    Private Sub OnSearchKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
         ' The filter is applied only when both text checks on the box pass.
         Dim condition As Boolean = Support.SlotHolder106.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch)), "", Support.ConstantTable.ReadInt32(18472) <> 0) = Support.ConstantTable.ReadInt32(18476) Or Support.EmptyStringCheck.Call(Support.SelfHolder042.Call(Support.Holder045.Invoke(txtSearch))) = Support.ConstantTable.ReadInt32(18480)
         If condition Then
