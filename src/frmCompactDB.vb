@@ -33,10 +33,9 @@ Public Class frmCompactDB
     End Sub
 
     ''' <summary>
-    ''' Handles KeyDown despite the name. KeyPreview lets Escape reach the form while a child
-    ''' control has focus.
+    ''' KeyPreview lets Escape reach the form while a child control has focus.
     ''' </summary>
-    Private Sub Form_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub Form_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Dim kcode As Keys = e.KeyCode
         Select Case kcode
             Case Keys.Escape
@@ -44,7 +43,7 @@ Public Class frmCompactDB
         End Select
     End Sub
 
-    Private Sub FillTranslation() Handles MyBase.Load
+    Private Sub frmCompactDB_Load() Handles MyBase.Load
         lblTitle.Font = New Font("Verdana", 14.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Me.SourceFileTextBox.Text = ""
         _SourceDataBase = StringDateHelpers.NormalizeText(Application.StartupPath) & "\config.ini"
