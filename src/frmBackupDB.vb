@@ -25,7 +25,7 @@ Public Class frmBackupDB
     ''' and joined on the system's separator, as the program holds its database path. The time
     ''' parts are not zero-padded, so 9:07:02 gives "972".
     ''' </summary>
-    Private Sub btnBrowseSource_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseDestButton.Click
+    Private Sub btnBrowseDest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseDestButton.Click
         Dim BrowseFF As New FolderBrowserDialog
         BrowseFF.ShowDialog
         Dim sdest As String, dest As String, FNm As String
