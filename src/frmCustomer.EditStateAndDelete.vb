@@ -88,7 +88,7 @@ Partial Public Class frmCustomer
     ''' Despite its name, this removes the selected customer. It checks that no other records use
     ''' it, asks for confirmation, and only then runs the delete command.
     ''' </summary>
-    Private Sub SaveCustomer(sender As Object, e As EventArgs) Handles cmdSave.Click
+    Private Sub DeleteCustomer(sender As Object, e As EventArgs) Handles cmdSave.Click
         Dim sCoName As String
         Dim lngCoId As Long
         Dim ans As Byte

@@ -22,7 +22,7 @@ Partial Public Class frmCustomer
             Case Keys.F9
                 If cmdDelete.Enabled Then StartEditing(sender, e)
             Case Keys.F10
-                If cmdSave.Enabled Then SaveCustomer(sender, e)
+                If cmdSave.Enabled Then DeleteCustomer(sender, e)
             Case Keys.F3
                 ' Stops F3 from also reaching the focused control as a keystroke.
                 e.SuppressKeyPress = True
