@@ -120,7 +120,7 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub SaveGridLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpBillDate.ValueChanged, DueDatePicker.ValueChanged
+    Private Sub UpdateDueDays(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpBillDate.ValueChanged, DueDatePicker.ValueChanged
         ' CDate throws if either date text cannot be parsed. The same calculation runs on exit.
         txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(dtlBillDate.Text), CDate(dtlBillDueDate.Text))
     End Sub
@@ -132,7 +132,7 @@ Partial Public Class frmInvBillDetail
         End If
     End Sub
 
-    Private Sub SaveGridLayoutOnExit(ByVal sender As Object, ByVal e As System.EventArgs) Handles DueDatePicker.Leave
+    Private Sub UpdateDueDaysOnLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DueDatePicker.Leave
         txtBillNoDay.Text = StringDateHelpers.FormatDayDifference(CDate(dtlBillDate.Text), CDate(dtlBillDueDate.Text))
     End Sub
 
