@@ -165,6 +165,6 @@ Partial Public Class frmInvBillMain
     ''' The divide key reloads the list as the save item does.
     ''' </summary>
     Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)
-        OnSaveClick(sender, e)
+        ReloadBillList(sender, e)
     End Sub
 End Class

@@ -74,7 +74,7 @@ Partial Public Class frmInvBillMain
     End Sub
     Private Sub OnIdleEvent(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub OnRefreshRequested(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+    Private Sub OnNewClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
 
         If AppFlags.IsQuietMode Then
             DatabaseModule.SqlText = lgc.getMsg(99131)
@@ -91,12 +91,12 @@ Partial Public Class frmInvBillMain
         DatabaseModule.IsUpdating = False
         Call ShowBillDetail()
     End Sub
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub ReloadBillList(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Me.GridControl1.DataSource = BuildInvoiceTable(False, 0)
         Call ConfigureGridColumns()
         Me.Refresh()
     End Sub
-    Private Sub OnProcessBills(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+    Private Sub OnEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If TryCast(Me.GridControl1.MainView, GridView).RowCount = 0 Then
         Else
             Try

@@ -7,7 +7,7 @@ Partial Public Class frmInvBillMain
     ''' Reloads the invoice grid for the range in dteFromDate and dteToDate. Any exception is
     ''' shown in a message box and the form stays open.
     ''' </summary>
-    Private Sub OnFormLoad3(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchDate.Click
+    Private Sub SearchByDate(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchDate.Click
         Dim nIndex01 As Long
         Dim grvDetailView As DevExpress.XtraGrid.Views.Grid.GridView
 

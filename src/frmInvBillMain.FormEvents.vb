@@ -10,7 +10,7 @@ Partial Public Class frmInvBillMain
     Friend WithEvents DateBeginPicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateBeginLabel As System.Windows.Forms.Label
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub OnFormActivated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If DatabaseModule.IsUpdating Then
             ' The grid is rebuilt only while IsUpdating is set.
             Me.InvoiceGrid.DataSource = Me.BuildInvoiceTable(False, DatabaseModule.LongValue)
@@ -34,9 +34,9 @@ Partial Public Class frmInvBillMain
         ' Keys.Add, Keys.Subtract and Keys.Divide are the numeric keypad keys, so the main-row
         ' plus, minus and slash keys do not trigger these actions.
         If key = Keys.Add Then
-            Me.OnRefreshRequested(sender, e)
+            Me.OnNewClick(sender, e)
         ElseIf key = Keys.Subtract Then
-            Me.OnProcessBills(sender, e)
+            Me.OnEditClick(sender, e)
         ElseIf key = Keys.Divide Then
             Me.HandleSaveClick(sender, e)
         ElseIf key = Keys.F12 Then
@@ -56,7 +56,7 @@ Partial Public Class frmInvBillMain
         Me.KeyPreview = True
         Me.ShowIcon = False
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        ' This makes the next OnFormLoad call rebuild the grid.
+        ' This makes the next OnFormActivated call rebuild the grid.
         DatabaseModule.IsUpdating = True
         Me.txtSearch.Text = ""
         currencyObject.ChangeCurrency(Me.DrtCurrency, False)
