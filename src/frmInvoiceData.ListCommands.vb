@@ -28,7 +28,7 @@ Partial Public Class frmInvoiceData
         OpenInvoiceDetail()
     End Sub
 
-    Private Sub SaveAndClose(ByVal sender As Object, ByVal e As EventArgs) Handles ItemListAll.Click
+    Private Sub ReloadInvoiceList(ByVal sender As Object, ByVal e As EventArgs) Handles ItemListAll.Click
         ' Columns are set up only after the new table is bound, the same order used wherever the
         ' grid is reloaded.
         GridBinder.Invoke(grdInvoices, LoadInvoiceTable(ConstantTable.ReadInt32(56588) <> 0, ConstantTable.ReadInt32(56592)))

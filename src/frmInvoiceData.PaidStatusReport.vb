@@ -98,7 +98,7 @@ Partial Public Class frmInvoiceData
 
 #Region "Buttons"
 
-    Private Sub OnExportClick(sender As System.Object, e As System.EventArgs) Handles btnReportPaidStatus.Click
+    Private Sub OnPaidStatusReportClick(sender As System.Object, e As System.EventArgs) Handles btnReportPaidStatus.Click
 
         ' The period dialog is modal, so the load below uses the period held in DatabaseModule
         ' once the dialog closes.

@@ -48,7 +48,7 @@ Partial Public Class frmInvoiceData
     End Sub
     '//--- Print Pdf Invoice ---*--- 06-07-2023
 
-    Private Sub OnSaveKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpDateBegin.KeyDown
+    Private Sub OnDateBeginKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpDateBegin.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Stops Enter from reaching the control, so the sent keystroke only moves focus to the
             ' next field.
@@ -57,7 +57,7 @@ Partial Public Class frmInvoiceData
         End If
     End Sub
 
-    Private Sub OnCancelKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpDateEnd.KeyDown
+    Private Sub OnDateEndKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpDateEnd.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             SendKeys.Send(StringTable2.GetString(11733))
