@@ -171,13 +171,13 @@ Partial Public Class frmInvoiceDetail
             chkTarget.Checked = False
         End If
     End Sub
-    Private Sub ConfirmOnEnterKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _dateDuePicker.KeyDown
+    Private Sub MoveNextOnDueDateKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _dateDuePicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = Not e.SuppressKeyPress
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub CancelOnEnterKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles _datePaidPicker.KeyDown
+    Private Sub MoveNextOnPaidDateKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles _datePaidPicker.KeyDown
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = Not e.SuppressKeyPress
             SendKeys.Send("{TAB}")

@@ -149,7 +149,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub RefreshDetailGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _searchTextBox.Enter
+    Private Sub OnSearchEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _searchTextBox.Enter
         Support.StringDateHelpers.ClearInputLanguages()
     End Sub
 
@@ -190,7 +190,7 @@ Partial Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub RefreshInvoiceTotals(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _customerNameTextBox.Enter
+    Private Sub OnCustomerNameEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _customerNameTextBox.Enter
         Support.StringDateHelpers.ClearInputLanguages()
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class frmInvoiceDetail
     ''' other invoices each accept a different set of edited columns. Any other column leaves the
     ''' row and the totals unchanged.
     ''' </summary>
-    Private Sub HandleCellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles _dataGridView.CellEndEdit
+    Private Sub RecalculateRowTotals(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles _dataGridView.CellEndEdit
         Try
             If blnFromPayReceItemRates Then
                 ' In rate-item mode only quantity and unit price edits go on.

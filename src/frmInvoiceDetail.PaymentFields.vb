@@ -92,7 +92,7 @@ Partial Public Class frmInvoiceDetail
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged(sender As Object, e As EventArgs) Handles chkShowColumns.CheckedChanged
+    Private Sub OnShowColumnsChanged(sender As Object, e As EventArgs) Handles chkShowColumns.CheckedChanged
         If CheckedStateReader.Invoke(chkShowColumns) Then
             ' Both branches look up the same two columns by name and differ only in the value they
             ' set.

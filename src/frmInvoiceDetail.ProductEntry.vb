@@ -93,7 +93,7 @@ Partial Public Class frmInvoiceDetail
         DatabaseModule.UserName = ""
         Holder043.Execute(txtProductCode)
     End Sub
-    Private Sub SpareButtonClick(sender As Object, e As EventArgs) Handles btnDelete.Click
+    Private Sub DeleteLineClick(sender As Object, e As EventArgs) Handles btnDelete.Click
         ' The delete button takes the current line off, as the delete key does.
         ApplyItemChange(StringTable2.GetString(9452))
     End Sub

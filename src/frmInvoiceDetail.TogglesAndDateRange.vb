@@ -29,17 +29,17 @@ Partial Public Class frmInvoiceDetail
         End If
     End Sub
 
-    Private Sub ApplyFilterClick(sender As Object, e As EventArgs) Handles dtpFromDate.ValueChanged
+    Private Sub OnFromDateChanged(sender As Object, e As EventArgs) Handles dtpFromDate.ValueChanged
         SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(InstanceHolder115.Invoke(dtpFromDate), InstanceHolder115.Invoke(dtpToDate)))
     End Sub
 
-    Private Sub ApplyConvertedFilterClick(sender As Object, e As EventArgs) Handles dtpToDate.ValueChanged
-        ' Fills the same label as ApplyFilterClick, but reads each date through TextPropertyReader
+    Private Sub OnToDateChanged(sender As Object, e As EventArgs) Handles dtpToDate.ValueChanged
+        ' Fills the same label as OnFromDateChanged, but reads each date through TextPropertyReader
         ' and ValueToDateConverter first.
         SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(ValueToDateConverter.Invoke(TextPropertyReader.Invoke(dtpFromDate)), ValueToDateConverter.Invoke(TextPropertyReader.Invoke(dtpToDate))))
     End Sub
 
-    Private Sub ConfirmAndSaveClick(sender As Object, e As EventArgs) Handles chkConfirm.Click
+    Private Sub ToggleConfirmColumn(sender As Object, e As EventArgs) Handles chkConfirm.Click
         ' When the selection matches the value read here, the handler returns before anything is
         ' marked.
         If RowCountReader.GetLimit(_dataGridView) = ResourceReader.ReadInt32(73344) Then
