@@ -220,7 +220,7 @@ Partial Public Class frmInvoiceMain
     End Sub
 
     Private Sub SaveInvoice(ByVal sender As Object, ByVal e As EventArgs)
-        SaveInvoice2(sender, e)
+        OnRefreshClick(sender, e)
     End Sub
 
     Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)

@@ -116,7 +116,7 @@ Partial Public Class frmInvoiceMain
 
     End Sub
 
-    Private Sub OnMainFormShown(sender As Object, e As EventArgs) Handles btnExit.Click
+    Private Sub OnExitClick(sender As Object, e As EventArgs) Handles btnExit.Click
         Support.ObjectDisposer.Invoke(Me)
     End Sub
 
@@ -169,7 +169,7 @@ Partial Public Class frmInvoiceMain
         OpenInvoiceDetail()
     End Sub
 
-    Private Sub SaveInvoice2(sender As Object, e As EventArgs) Handles btnRefresh.Click
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs) Handles btnRefresh.Click
         Try
             ' The check box state, as 1 or 0, is compared with a stored value to choose between
             ' the two table layouts.
