@@ -40,7 +40,7 @@ Partial Public Class frmMain
         _logFilePath = HardwareQuery.GetCombinedIdentifier()
     End Sub
 
-    Private Sub ConfirmPrint(sender As Object, e As EventArgs) Handles itemSetupPrint.Click
+    Private Sub OpenSetMargin(sender As Object, e As EventArgs) Handles itemSetupPrint.Click
         frmSetMargin.ShowDialog
 
     End Sub
@@ -82,7 +82,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub ConfirmCancel(sender As Object, e As EventArgs) Handles itemCompanySetup.Click
+    Private Sub OpenCompanySetup(sender As Object, e As EventArgs) Handles itemCompanySetup.Click
         frmCompanySetup.ShowDialog()
     End Sub
 
@@ -124,7 +124,7 @@ Partial Public Class frmMain
         Me.Close()
     End Sub
 
-    Private Sub ConfirmSave(sender As Object, e As EventArgs) Handles itemBackup.Click
+    Private Sub OpenBackupDB(sender As Object, e As EventArgs) Handles itemBackup.Click
         frmBackupDB.ShowDialog()
     End Sub
 

@@ -14,7 +14,7 @@ Partial Public Class frmMain
         Process.Start(StringTable2.GetString(177819))
     End Sub
 
-    Private Sub LoadWindowSettings(sender As Object, e As System.EventArgs) Handles swToolBar.ValueChanged
+    Private Sub OnToolBarSwitchChanged(sender As Object, e As System.EventArgs) Handles swToolBar.ValueChanged
         If VisibleStateReader.Invoke(Me.barManager) Then
             MenuItemVisibilitySetter.Invoke(Me.mnuClosedTabs, ResourceReader.ReadInt32(82980) <> 0)
             _isInitialized = ResourceReader.ReadInt32(82984) <> 0
@@ -124,7 +124,7 @@ Partial Public Class frmMain
         End Select
     End Sub
 
-    Private Sub CloseDialogHandler(sender As Object, e As System.EventArgs) Handles itemAbout.Click
+    Private Sub OpenAbout(sender As Object, e As System.EventArgs) Handles itemAbout.Click
         ' ShowDialog blocks until the dialog closes. A closed modal form is hidden, not disposed,
         ' so this default instance is reused on the next call.
         My.Forms.frmSampleForm.ShowDialog()
