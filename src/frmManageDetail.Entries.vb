@@ -40,7 +40,7 @@ Partial Public Class frmManageDetail
     ''' <summary>
     ''' F8 / Delete: the chosen entry is removed from the list.
     ''' </summary>
-    Private Sub HandleInsertRecord(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click
+    Private Sub HandleDeleteClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click
         Dim list As String() = ListColumns()
         ChangeList("DELETE FROM [" & list(0) & "] WHERE [" & list(1) & "] = ?", grdManage.CurrentRow.Cells(list(3)).Value)
     End Sub

@@ -49,7 +49,7 @@ Partial Public Class frmManageDetail
             Case Keys.F9
                 HandleEditToggle(sender, e)
             Case Keys.F8
-                HandleInsertRecord(sender, e)
+                HandleDeleteClick(sender, e)
             Case Keys.Escape
                 Me.Close()
         End Select
