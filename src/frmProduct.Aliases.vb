@@ -31,7 +31,7 @@ Partial Public Class frmProduct
     End Sub
 
     Private Sub btnDeleteClick(ByVal sender As Object, ByVal e As EventArgs)
-        HandleSaveClick(sender, e)
+        HandleDeleteClick(sender, e)
     End Sub
 
     ''' <summary>F10 picks the item's picture, as the browse button does; the browse reads neither argument.</summary>

@@ -81,7 +81,7 @@ Partial Public Class frmProduct
         txtSearch.ReadOnly = ResourceReader.ReadInt32(91344) <> 0
     End Sub
 
-    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+    Private Sub HandleDeleteClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim productId As Long
         Dim productName As String
         Dim answer As Byte

@@ -196,7 +196,7 @@ Partial Public Class frmProduct
     Private Sub HandleNoOpEventOne(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub UpdateSelectionState(sender As Object, e As EventArgs) Handles ChkShowBarcode.CheckedChanged
+    Private Sub ToggleBarcodeColumn(sender As Object, e As EventArgs) Handles ChkShowBarcode.CheckedChanged
         If GrdVwTransaction.RowCount = 0 Then
 
         Else
