@@ -27,7 +27,7 @@ Partial Public Class frmQuotationDetail
             Case Keys.F3
                 Call ValidateCode("")
             Case Keys.F5
-                Call SaveQuotation(sender, e)
+                Call PreviewQuotation(sender, e)
             Case Keys.F6
                 Call SaveButtonClick(sender, e)
             Case Keys.F8

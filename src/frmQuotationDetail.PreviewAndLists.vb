@@ -8,7 +8,7 @@ Partial Public Class frmQuotationDetail
     ''' <summary>
     ''' An empty grid only shows a message and returns focus to item entry; no report is built.
     ''' </summary>
-    Private Sub SaveQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
+    Private Sub PreviewQuotation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
         If Me.detailGrid.RowCount = 0 Then
             MessageBox.Show(mmsgRsPleaseSaved, ApplicationTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.txtItemCode.Focus()

@@ -100,7 +100,7 @@ Partial Public Class frmQuotationDetail
 
             SaveQuotationDetail()
             tabMain.SelectedTab = tabItems
-            Me.SaveQuotation(sender, e)
+            Me.PreviewQuotation(sender, e)
         End If
     End Sub
 
