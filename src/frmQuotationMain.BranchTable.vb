@@ -76,7 +76,7 @@ Partial Public Class frmQuotationMain
         Return _quotationTable
     End Function
 
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles Me.FormClosed
+    Private Sub HandleFormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 
@@ -104,7 +104,7 @@ Partial Public Class frmQuotationMain
 
     End Sub
 
-    Private Sub SaveQuotation(sender As Object, e As EventArgs) Handles ButtonItem1.Click
+    Private Sub StartNewQuotation(sender As Object, e As EventArgs) Handles ButtonItem1.Click
         If AppFlags.IsQuietMode Then
             DatabaseModule.SqlText = "Select Count(ID) From QOTHD"
             ' Blocks only when more than 10 exist; with exactly 10, an 11th can still be

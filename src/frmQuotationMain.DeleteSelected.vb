@@ -4,7 +4,7 @@ Imports Support
 Partial Public Class frmQuotationMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub ProcessQuotationLines(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemDelete.Click
+    Private Sub DeleteSelectedQuotations(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itemDelete.Click
         Dim nQuotationId As Long
 
         If gvOrderView.RowCount = 0 Then

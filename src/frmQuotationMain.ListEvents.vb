@@ -14,9 +14,9 @@ Imports Support
 Partial Public Class frmQuotationMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnSaveButtonClick(sender As Object, e As EventArgs) Handles btnQuery.Click, Me.Load
+    Private Sub LoadQuotationList(sender As Object, e As EventArgs) Handles btnQuery.Click, Me.Load
         Try
-            ' The same item-wise or quotation-wise branch appears in OnQuantityKeyPress, so a
+            ' The same item-wise or quotation-wise branch appears in OnSearchKeyPress, so a
             ' change to one should be made in both. Columns and summaries are configured only
             ' after the new table is bound, so they apply to that table.
             If If(BoolConverter.Invoke(itemWiseCheck), 1, 0) = ConstantTable.ReadInt32(106564) Then
@@ -68,7 +68,7 @@ Partial Public Class frmQuotationMain
         End Try
     End Sub
 
-    Private Sub OnQuantityKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
+    Private Sub OnSearchKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
         If SlotHolder106.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit)), "", ConstantTable.ReadInt32(106632) <> 0) = ConstantTable.ReadInt32(106636) Or EmptyStringCheck.InvokeShared(SelfHolder042.InvokeShared(Holder045.Invoke(searchTextEdit))) = ConstantTable.ReadInt32(106640) Then Exit Sub
         If InstanceHolder023.Invoke(e) = ConstantTable.ReadInt32(106644) Then
             KeyPressHandledSetter.Invoke(e, ConstantTable.ReadInt32(106648) <> 0)

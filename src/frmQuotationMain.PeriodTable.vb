@@ -64,7 +64,7 @@ Partial Public Class frmQuotationMain
         Return _quotationTable
     End Function
 
-    Private Sub HandleSaveRequest(sender As Object, e As EventArgs) Handles ButtonItem3.Click
+    Private Sub EditQuotation(sender As Object, e As EventArgs) Handles ButtonItem3.Click
         Dim QuotationID As Long
         If Not (TryCast(Me.gcQuotations.MainView, GridView).RowCount = ResourceReader.ReadInt32(107164)) Then
             QuotationID = CLng(Me.gvQuotations.GetRowCellValue(Me.gvQuotations.FocusedRowHandle, Me.gvQuotations.Columns(StringTable2.GetString(205762))))
