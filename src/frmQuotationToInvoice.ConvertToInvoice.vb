@@ -52,7 +52,7 @@ Partial Public Class frmQuotationToInvoice
         End If
     End Sub
 
-    Private Sub SaveQuotationClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub ReloadQuotationsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         gridMaterielInfo.DataSource = BuildInvoiceTable(False, 0)
         ConfigureQuotationGrid()
         ConfigureGridSummaries()
