@@ -36,7 +36,7 @@ Partial Public Class frmReceivedDetail
         End If
     End Sub
 
-    Private Sub SaveCoverPage(sender As Object, e As System.EventArgs) Handles btnPreview.Click
+    Private Sub PreviewCoverPage(sender As Object, e As System.EventArgs) Handles btnPreview.Click
         Dim arcover As arCoverPage
         Dim ex As System.Exception
 

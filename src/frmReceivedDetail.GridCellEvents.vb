@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class frmReceivedDetail
     Inherits Form
 
-    Private Sub HandleDetailCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellEndEdit
+    Private Sub RecalculateRowTotals(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellEndEdit
         Dim QtyPriceAmo, DiscAmo, LineAmo, PctDiscAmo, GrossAmo As Double
         Try
             Select Case e.ColumnIndex
@@ -58,7 +58,7 @@ Partial Public Class frmReceivedDetail
         End Try
     End Sub
 
-    Private Sub HandleDetailCellKey(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellClick
+    Private Sub HandleDetailCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellClick
         Select Case e.ColumnIndex
             Case 0, 1
 

@@ -2,7 +2,7 @@ Imports Support
 Partial Public Class frmReceivedDetail
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles grvItem.KeyDown
+    Private Sub OnItemGridKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles grvItem.KeyDown
         Dim productName As String
         Dim productId As Object = grvItem.GetFocusedRowCellValue(grvItemSecColProId)
         ' An open product window is switched to view mode on every key, not just Delete.
@@ -51,7 +51,7 @@ Partial Public Class frmReceivedDetail
     Private Sub OnButtonClick(sender As Object, e As System.EventArgs)
         Support.StringDateHelpers.ClearInputLanguages()
     End Sub
-    Private Sub OnFormKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles grvItem.KeyPress
+    Private Sub OnItemGridKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles grvItem.KeyPress
         Dim keyPress As TextBox
         If grdItem.Visible = True Then
             ' Any keystroke puts an open product window into new mode.
