@@ -240,7 +240,7 @@ Partial Public Class frmReceivedMain
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs)
-        SaveAndClose(sender, e)
+        OnSaveItemClick(sender, e)
     End Sub
 
     Private Sub cmdCloseForm_Click(ByVal sender As Object, ByVal e As EventArgs)

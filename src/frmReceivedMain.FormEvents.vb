@@ -11,7 +11,7 @@ Partial Public Class frmReceivedMain
     Friend WithEvents ThirdLabel As System.Windows.Forms.Label
     Friend WithEvents SaleCustomerItem As DevComponents.DotNetBar.ButtonItem
 
-    Private Sub HandleLoad(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub ReloadOnActivated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Reloads only on the first call or after the name or customer code has changed; later
         ' calls with all flags clear leave the lists as they are.
         If (isActive = False Or isChangeName Or isChangeCodeCust) Then 'hỗ trợ chức năng chuyển nhóm ncc

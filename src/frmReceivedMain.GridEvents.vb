@@ -56,14 +56,14 @@ Partial Public Class frmReceivedMain
         End If
     End Sub
 
-    Private Sub SaveAndClose(sender As Object, e As EventArgs) Handles SaveItem.Click
+    Private Sub OnSaveItemClick(sender As Object, e As EventArgs) Handles SaveItem.Click
         isEditMode = 2
         setTranControls(True, True)
         dgvReceived_click()
         isRecordFoundReceived(Me)
     End Sub
 
-    Private Sub ConfigureGroupSummary(sender As Object, e As EventArgs) Handles LoadItem.Click
+    Private Sub OnLoadItemClick(sender As Object, e As EventArgs) Handles LoadItem.Click
         ' This handler has no Try, so a missing focused row raises to the caller.
         Dim ReceivedID As Integer = dgvReceived.GetDataRow(dgvReceived.FocusedRowHandle).Item("ReceivedID").ToString
         isEditMode = 1
