@@ -11,7 +11,7 @@ Partial Public Class frmSearchData
 
 #Region "Methods"
 
-    Private Sub ApplyStoredOption(ByVal sender As Object, ByVal e As EventArgs) Handles itemRefresh.Click
+    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs) Handles itemRefresh.Click
         LoadSearchResults()
     End Sub
 
@@ -28,7 +28,7 @@ Partial Public Class frmSearchData
         End If
     End Sub
 
-    Private Sub HandleSearchKeyDown(sender As Object, e As KeyEventArgs) Handles dgvData.KeyDown
+    Private Sub HandleGridKeyDown(sender As Object, e As KeyEventArgs) Handles dgvData.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Enter acts like clicking the current cell, when the grid has a current cell.
             If grdView.CurrentCell IsNot Nothing Then
