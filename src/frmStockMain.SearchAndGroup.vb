@@ -52,7 +52,7 @@ Partial Public Class frmStockMain
         End If
     End Sub
 
-    Private Sub AddStockItem(sender As Object, e As EventArgs) Handles bni_Refresh.Click
+    Private Sub ReloadStockList(sender As Object, e As EventArgs) Handles bni_Refresh.Click
         If dgvStockView.RowCount = ResourceReader.ReadInt32(136132) Then
             Exit Sub
         End If

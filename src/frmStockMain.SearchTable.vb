@@ -153,7 +153,7 @@ Partial Public Class frmStockMain
 
     End Sub
 
-    Private Sub btnShow_Click(sender As Object, e As EventArgs) Handles bni_add.Click
+    Private Sub OnAddClick(sender As Object, e As EventArgs) Handles bni_add.Click
         ' In quiet mode, a pending-records count above the limit shows a message and stops before
         ' any flag changes.
         If AppFlags.IsQuietMode Then
