@@ -7,7 +7,7 @@ Partial Public Class arCashReceiptTaxA4
     ''' Refills every header control each time it runs, so no text from an earlier run survives.
     ''' sender and e are not read.
     ''' </summary>
-    Private Sub OnPageHeaderChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
+    Private Sub OnPageHeaderFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
 
         TextSetter.Invoke(lblHeader, StringTable2.GetString(295577))
         TextSetter.Invoke(lblSubHeader, "")

@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arInvBillA4
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub OnDetailFormat(sender As Object, e As EventArgs) Handles PageHeader1.Format
+    Private Sub OnPageHeaderFormat(sender As Object, e As EventArgs) Handles PageHeader1.Format
         Dim strParts As String()
 
         ' Only an _instanceCount equal to the stored value gets the original title. Every other

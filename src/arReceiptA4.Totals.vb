@@ -13,7 +13,7 @@ Partial Public Class arReceiptA4
     ''' Fills the receipt detail from the open invoice screen, formatting every amount with one
     ''' shared number format from the string table.
     ''' </summary>
-    Private Sub FormatDetailSection(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
+    Private Sub OnPageFooterFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
         ' An empty receipt id means no receipt is loaded. Only the amount, words, footer and
         ' narration fields are blanked. Check boxes, cheque details, logo and print dates keep
         ' their earlier values.

@@ -7,7 +7,7 @@ Partial Public Class arReceiptA405
     ''' This fills the receipt header from the open invoice entry form and the product record. Steps
     ''' that read text back from report boxes depend on the order below.
     ''' </summary>
-    Private Sub PrintInvoiceDetail2(sender As Object, e As EventArgs) Handles PageFooterSection.Format
+    Private Sub OnPageFooterFormat(sender As Object, e As EventArgs) Handles PageFooterSection.Format
         Dim strPhoneFax As String
         Dim strWebEmail As String
         Dim parts As String()

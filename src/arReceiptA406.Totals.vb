@@ -10,7 +10,7 @@ Partial Public Class arReceiptA406
     ''' Runs for each detail section and copies values from the open invoice entry form into the
     ''' receipt controls.
     ''' </summary>
-    Private Sub OnDetailFormat(sender As Object, e As System.EventArgs) Handles PageFooter1.Format
+    Private Sub OnPageFooterFormat(sender As Object, e As System.EventArgs) Handles PageFooter1.Format
         Dim receiptType As Integer
         ' With no bill number, every amount, the remarks and the footer are cleared. The title and
         ' receipt numbers are still set after this block.

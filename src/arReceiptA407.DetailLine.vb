@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptA407
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
+    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
         txtSerialNo.Text = CStr(_currentPage) & StringTable2.GetString(3425)
         With ReportContext.ActiveDocument.InvoiceDetail
             If ._showIdCheckBox.Checked Then

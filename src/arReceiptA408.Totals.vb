@@ -3,7 +3,7 @@ Partial Public Class arReceiptA408
 
 #Region "Methods/Sub/Functions"
 
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
+    Private Sub OnPageFooterFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
 
         Dim rptFrmInvoice, rptFrmPayment As frmInvoiceDetail
         Dim ARDetailFuncID As Integer

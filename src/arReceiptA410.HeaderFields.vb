@@ -10,7 +10,7 @@ Partial Public Class arReceiptA410
     ''' the currency caption, bank code, logo and header positions, company and client text, and
     ''' optional field visibility.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
+    Private Sub OnPageHeaderFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Dim phoneLine As String
         Dim webLine As String
         Dim parts As String()

@@ -8,7 +8,7 @@ Partial Public Class arReceiptNormal3
     ' The logo file, read once per report run and shown on every page.
     Private oLogo As System.Drawing.Image
 
-    Private Sub FormatDetail(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageHeaderBand.Format
+    Private Sub OnPageHeaderFormat(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageHeaderBand.Format
 
         ' Blank receipt: only the amount and remark fields are cleared. Logo, caption and payment
         ' date keep whatever they already hold.

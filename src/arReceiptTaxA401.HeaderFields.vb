@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA401
     ''' before the report runs, since every step below reads them without a check. Labels and fields
     ''' that no branch touches keep their designed text and visibility.
     ''' </summary>
-    Private Sub arReceiptTaxA401_ReportStart(sender As Object, e As EventArgs) Handles PageHeaderSection.Format
+    Private Sub OnPageHeaderFormat(sender As Object, e As EventArgs) Handles PageHeaderSection.Format
         Dim contactText As String
         Dim onlineText As String
         Dim parts As String()

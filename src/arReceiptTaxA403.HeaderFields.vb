@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA403
     ''' Reads every value from ReportContext.ActiveDocument.InvoiceDetail, so that document must be
     ''' set before this runs. If it is Nothing, the first access throws NullReferenceException.
     ''' </summary>
-    Private Sub HandleReportStart3(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
+    Private Sub OnPageHeaderFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader1.Format
         Dim _strPhones As String
         Dim _strContacts As String
         Dim _strParts As String()

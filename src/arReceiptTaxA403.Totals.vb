@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA403
     Private logoImage As Image
     Private stampImage As Image
 
-    Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
+    Private Sub OnPageFooterFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter1.Format
 
         Dim objSalesInv As frmInvoiceDetail, objInv As frmInvoiceDetail, intDocumentType As Integer, _
             blTest As Boolean, blShow As Boolean

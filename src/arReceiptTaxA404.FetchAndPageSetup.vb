@@ -22,7 +22,7 @@ Partial Public Class arReceiptTaxA404
         End If
     End Sub
 
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
+    Private Sub AdvanceReportCode(ByVal sender As Object, ByVal eArgs As System.EventArgs) Handles Me.ReportStart
 
         ' _reportCode is Shared, so every instance of this report reads and changes the same
         ' value, and it carries over from one report run to the next.

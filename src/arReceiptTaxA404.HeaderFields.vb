@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA404
 	''' It reads the window's controls directly, so that window must still be open while the report
 	''' formats.
 	''' </summary>
-	Private Sub DetailFormat2(sender As Object, e As EventArgs) Handles PageHeader.Format
+	Private Sub OnPageHeaderFormat(sender As Object, e As EventArgs) Handles PageHeader.Format
 		Dim locationText As String
 		Dim phoneText As String
 		Dim textParts As String()

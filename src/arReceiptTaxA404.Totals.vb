@@ -12,7 +12,7 @@ Partial Public Class arReceiptTaxA404
     ''' detail form, and it either blanks the amounts or copies and formats them. The seller
     ''' block at the end runs in both cases.
     ''' </summary>
-    Private Sub HandleReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter.Format
+    Private Sub OnPageFooterFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter.Format
         Dim frmInvoice, frmDetails As frmInvoiceDetail
         Dim lReceiptType As Integer
         ' The result of SlotHolder106 on the report's invoice key, compared with a stored

@@ -11,7 +11,7 @@ Partial Public Class arReceiptTaxA405
     ''' unset keep the value from the designer or from an earlier pass, so each branch must set
     ''' everything it relies on.
     ''' </summary>
-    Private Sub FormatDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeaderSection.Format
+    Private Sub OnPageHeaderFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeaderSection.Format
         Dim phoneText, webText As String
         Dim parts() As String
         Dim invoiceForm As frmInvoiceDetail

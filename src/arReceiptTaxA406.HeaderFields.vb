@@ -11,7 +11,7 @@ Partial Public Class arReceiptTaxA406
     ''' RecordStore.Product, then fills the title, company block, client block and dates, and sets
     ''' which of them are visible.
     ''' </summary>
-    Private Sub OnDetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeaderBand.Format
+    Private Sub OnPageHeaderFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeaderBand.Format
         Dim contactLine, webLine As String
         Dim parts As String()
         Dim f As frmInvoiceDetail

@@ -11,7 +11,7 @@ Partial Public Class arReceiptTaxA407
     ''' form, reached through ReportContext.ActiveDocument.InvoiceDetail or the frm variable set
     ''' from it.
     ''' </summary>
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportPageHeader.Format
+    Private Sub OnPageHeaderFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportPageHeader.Format
         Dim sPhone, sContact As String
         Dim sParts() As String
         Dim frm As frmInvoiceDetail

@@ -9,7 +9,7 @@ Partial Public Class arReceiptTaxA407
     ' Each image file is read once per report run and shown on every page.
     Private logoImage As Image
 
-    Private Sub HandleReportStart(sender As Object, e As EventArgs) Handles ReportPageFooter.Format
+    Private Sub OnPageFooterFormat(sender As Object, e As EventArgs) Handles ReportPageFooter.Format
         ' With no invoice id, only the amount fields are cleared. The logo, company name and
         ' discount caption keep their designer values.
         If Me.txtInvoiceId.Text = "" Then

@@ -61,7 +61,7 @@ Partial Public Class arReceiptTaxA408
     ''' </summary>
     Private Shared _reportFlags As Integer
 
-    Private Sub OnGroupFormat(sender As Object, e As EventArgs) Handles MyBase.ReportStart
+    Private Sub AdvanceReportFlags(sender As Object, e As EventArgs) Handles MyBase.ReportStart
         ' The comparison result becomes 1 or 0 before it is tested, so this branch only behaves as
         ' intended while the table value is 0 or 1.
         If If(_reportFlags < Support.ConstantTable.GetValue(270100), 1, 0) = Support.ConstantTable.GetValue(270104) Then

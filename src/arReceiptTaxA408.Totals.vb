@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA408
     ''' document title, address and footer number are set on every path; amounts, customer,
     ''' remark, logo and headers only when an invoice is present.
     ''' </summary>
-    Private Sub ReportStart(ByVal sender As Object, ByVal eArgs As EventArgs) Handles PageFooterSection.Format
+    Private Sub OnPageFooterFormat(ByVal sender As Object, ByVal eArgs As EventArgs) Handles PageFooterSection.Format
         Dim varEmptyDetail As frmInvoiceDetail
         Dim varInvoiceDetail As frmInvoiceDetail
         Dim I As Integer

@@ -8,7 +8,7 @@ Partial Public Class arReceiptTaxA409
     ''' RecordStore.Defaults. The form controls are read at the moment this runs, so the
     ''' printout shows whatever is in the form then, saved or not.
     ''' </summary>
-    Private Sub DetailFormat(ByVal sender As Object, ByVal e As EventArgs) Handles HeaderSection.Format
+    Private Sub OnPageHeaderFormat(ByVal sender As Object, ByVal e As EventArgs) Handles HeaderSection.Format
         Dim phoneLine As String
         Dim faxLine As String
         Dim parts As String()

@@ -3,7 +3,7 @@ Imports Support
 Partial Public Class arReceiptTaxA410
     Inherits DataDynamics.ActiveReports.ActiveReport
 
-    Private Sub OnReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter.Format
+    Private Sub OnPageFooterFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter.Format
         Dim receiptType As Integer
         ' The receipt number text is compared with an empty string. One outcome clears every
         ' amount field, and the other fills them from the active invoice form.

@@ -89,7 +89,7 @@ Public Class CashSaleTests
         ' and date, the sale being the document printed.
         Dim stopped As Exception = Record.Exception(Sub() slip.ReceiptButton.PerformClick())
 
-        Assert.Contains("at BelriRia.arCashReceiptTaxA4.OnPageHeaderChanged", stopped.StackTrace)
+        Assert.Contains("at BelriRia.arCashReceiptTaxA4.OnPageHeaderFormat", stopped.StackTrace)
         Assert.Same(cash.DetailGrid, ReportContext.ActiveDocument.ReceiptData)
         Assert.Same(cash.txtCashNumber, ReportContext.ActiveDocument.frmRecibo.txtNumero)
         Assert.Same(cash.dtpCashDate, ReportContext.ActiveDocument.frmRecibo.dtpFecha)

@@ -69,7 +69,7 @@ Public Class ReportTests
         invoice.txtNarration.Text = ""
         Dim receipt As New arReceiptA4()
         receipt.txtReceiptId.Text = "7"
-        RunHandler(receipt, "FormatDetailSection")
+        RunHandler(receipt, "OnPageFooterFormat")
         Assert.Equal("", receipt.txtNarration.Text)
         Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
     End Sub
