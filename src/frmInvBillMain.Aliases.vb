@@ -160,11 +160,4 @@ Partial Public Class frmInvBillMain
     Private Function GroupBillRowCount(ByVal database As clsDataBase, ByVal sql As String) As Long
         Return database.RecordCount(sql)
     End Function
-
-    ''' <summary>
-    ''' The divide key reloads the list as the save item does.
-    ''' </summary>
-    Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)
-        ReloadBillList(sender, e)
-    End Sub
 End Class

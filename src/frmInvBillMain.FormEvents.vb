@@ -38,7 +38,7 @@ Partial Public Class frmInvBillMain
         ElseIf key = Keys.Subtract Then
             Me.OnEditClick(sender, e)
         ElseIf key = Keys.Divide Then
-            Me.HandleSaveClick(sender, e)
+            Me.ReloadBillList(sender, e)
         ElseIf key = Keys.F12 Then
             ' Suppressing the key press keeps F12 from reaching the focused control.
             e.SuppressKeyPress = True

@@ -219,10 +219,6 @@ Partial Public Class frmInvoiceMain
         ConfigureGridColumns()
     End Sub
 
-    Private Sub SaveInvoice(ByVal sender As Object, ByVal e As EventArgs)
-        OnRefreshClick(sender, e)
-    End Sub
-
     Private Sub HandleSaveClick(ByVal sender As Object, ByVal e As EventArgs)
         SaveAndOpenExportedFile(sender, e)
     End Sub

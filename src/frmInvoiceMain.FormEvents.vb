@@ -42,7 +42,7 @@ Partial Public Class frmInvoiceMain
             Case ConstantTable.ReadInt32(74944)
                 Call LoadInvoiceData(sender, e)
             Case ConstantTable.ReadInt32(74948)
-                Call SaveInvoice(sender, e)
+                Call OnRefreshClick(sender, e)
             Case ConstantTable.ReadInt32(74952)
                 KeyHandledSetter.Invoke(e, ConstantTable.ReadInt32(74956) <> 0)
             Case ConstantTable.ReadInt32(74960)
