@@ -23,18 +23,18 @@ Partial Public Class arQuotationA401
             If isChecked Then ProtectedSelfHolder040.Execute(txtDescription, InstanceHolder095.Apply(TextConverter.Execute(txtDescription), StringTable2.GetString(130359), SelfHolder042.Apply(SharedHolder062.Apply(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171592)))))))
         End If
 
-        ProtectedSelfHolder040.Execute(txtQuantity, InstanceHolder095.Apply(SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171596)))), StringTable2.GetString(9062)), StringTable2.GetString(69588), SelfHolder042.Apply(SharedHolder062.Apply(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171600)))))))
-        ProtectedSelfHolder040.Execute(txtRate, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171604)))), StringTable2.GetString(9062)))
+        ProtectedSelfHolder040.Execute(txtQuantity, InstanceHolder095.Apply(SlotHolder026.Apply(ValueToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171596)))), StringTable2.GetString(9062)), StringTable2.GetString(69588), SelfHolder042.Apply(SharedHolder062.Apply(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171600)))))))
+        ProtectedSelfHolder040.Execute(txtRate, SlotHolder026.Apply(ValueToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171604)))), StringTable2.GetString(9062)))
 
         ' The screen's tax option picks which of two formats fills the tax column.
         isChecked = CheckedStateReader.Invoke(ReportContext.ActiveDocument.QuotationForm.TaxOption)
         If isChecked Then
-            ProtectedSelfHolder040.Execute(txtTax, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171608)))), StringTable2.GetString(9062)))
+            ProtectedSelfHolder040.Execute(txtTax, SlotHolder026.Apply(ValueToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171608)))), StringTable2.GetString(9062)))
         Else
             ProtectedSelfHolder040.Execute(txtTax, SharedHolder062.Apply(TextConcatenator.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171612))), StringTable2.GetString(10647))))
         End If
 
-        ProtectedSelfHolder040.Execute(txtAmount, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171616)))), StringTable2.GetString(9062)))
+        ProtectedSelfHolder040.Execute(txtAmount, SlotHolder026.Apply(ValueToDoubleConverter.Invoke(CellValueReader.Execute(InstanceHolder104.Execute(InstanceHolder134.Execute(NoddyHolder.Execute(Holder41.Execute(quotationForm.GridItems), _rowCount)), ResourceReader.ReadInt32(171616)))), StringTable2.GetString(9062)))
 
         quotationForm = QuotationDetailFormHolder.QuotationDetailForm
 

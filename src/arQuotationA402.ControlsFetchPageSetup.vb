@@ -61,9 +61,9 @@ Partial Public Class arQuotationA402
         If _quotationNo > RowCountReader.GetLimit(ReportContext.ActiveDocument.Params.intPrintingA4_32LinesVersion) Then
             ' The table value becomes a Boolean by comparison with zero, so any nonzero entry
             ' counts as True.
-            FetchHelper.SetEof(e, ConstantTable.GetValue(174816) <> 0)
+            FetchEofSetter.Invoke(e, ConstantTable.GetValue(174816) <> 0)
         Else
-            FetchHelper.SetEof(e, ConstantTable.GetValue(174820) <> 0)
+            FetchEofSetter.Invoke(e, ConstantTable.GetValue(174820) <> 0)
         End If
     End Sub
 

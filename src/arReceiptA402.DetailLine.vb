@@ -27,23 +27,23 @@ Partial Public Class arReceiptA402
                 End If
             End If
 
-            ProtectedSelfHolder040.Invoke(fldQty, SlotHolder026.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189420)))), StringTable2.GetString(9062)))
+            ProtectedSelfHolder040.Invoke(fldQty, SlotHolder026.Invoke(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189420)))), StringTable2.GetString(9062)))
             ProtectedSelfHolder040.Invoke(fldUnit, SelfHolder042.Invoke(SharedHolder062.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189424))))))
         End With
 
         If BoolConverter.Invoke(frmInvoiceDetail.ShowPrices) Then
             With ReportContext.ActiveDocument.InvoiceDetail
-                ProtectedSelfHolder040.Invoke(fldPrice, SlotHolder026.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189428)))), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(fldPrice, SlotHolder026.Invoke(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189428)))), StringTable2.GetString(9062)))
                 If CheckedStateReader.Invoke(frmInvoiceDetail.TaxIncluded) Then
-                    ProtectedSelfHolder040.Invoke(fldTax, SlotHolder026.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189432)))), StringTable2.GetString(9062)))
+                    ProtectedSelfHolder040.Invoke(fldTax, SlotHolder026.Invoke(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189432)))), StringTable2.GetString(9062)))
                 Else
                     ' This branch works the tax out from other cells of the row instead of reading
                     ' a tax cell.
-                    ProtectedSelfHolder040.Invoke(fldTax, AmountToTextConverter.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189436)))) * ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189440)))) / ResourceReader.ReadDouble(189444) * LeadingNumberReader.Invoke(BoxedValueCopier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189452)))))))
+                    ProtectedSelfHolder040.Invoke(fldTax, AmountToTextConverter.Invoke(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189436)))) * ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189440)))) / ResourceReader.ReadDouble(189444) * LeadingNumberReader.Invoke(BoxedValueCopier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189452)))))))
                 End If
                 ' The line amount adds the tax read back from fldTax's text, so fldTax must be
                 ' filled first.
-                ProtectedSelfHolder040.Invoke(fldAmount, SlotHolder026.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189456)))) + DoubleConverter.Invoke(TextConverter.Invoke(fldTax)), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(fldAmount, SlotHolder026.Invoke(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.lsvInvoiceDetail), _lineNumber)), ResourceReader.ReadInt32(189456)))) + DoubleConverter.Invoke(TextConverter.Invoke(fldTax)), StringTable2.GetString(9062)))
             End With
             ' This is parsed from the formatted amount text, so the total uses the printed value.
             ' It only grows when prices are shown.

@@ -15,7 +15,7 @@ Partial Public Class arReceiptA406
 		Else
 			ProtectedSelfHolder040.Invoke(Me.txtDescription, SelfHolder042.Apply(SharedHolder062.Apply(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(invoiceForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204544))))))
 		End If
-		ProtectedSelfHolder040.Invoke(Me.txtQuantity, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(invoiceForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204548)))), StringTable2.GetString(9062)))
+		ProtectedSelfHolder040.Invoke(Me.txtQuantity, SlotHolder026.Apply(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(invoiceForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204548)))), StringTable2.GetString(9062)))
 		ProtectedSelfHolder040.Invoke(Me.txtUnit, SelfHolder042.Apply(SharedHolder062.Apply(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(invoiceForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204552))))))
 		If If(SlotHolder106.Apply(SelfHolder042.Apply(SharedHolder062.Apply(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(invoiceForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204556))))), "", ResourceReader.ReadInt32(204560) <> 0) = ResourceReader.ReadInt32(204564), 1, 0) = ResourceReader.ReadInt32(204568) Then
 			If BoolConverter.Invoke(invoiceForm.IncludeExtra) Then
@@ -27,17 +27,17 @@ Partial Public Class arReceiptA406
 		invoiceForm = InvoiceDetailFormHolder.Form
 		If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.ShowRates) Then
 			Dim detailForm As frmInvoiceDetail = ReportContext.ActiveDocument.InvoiceDetail
-			ProtectedSelfHolder040.Invoke(Me.txtRate, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204576)))), StringTable2.GetString(9062)))
+			ProtectedSelfHolder040.Invoke(Me.txtRate, SlotHolder026.Apply(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204576)))), StringTable2.GetString(9062)))
 			If CheckedStateReader.Invoke(ReportContext.ActiveDocument.InvoiceDetail.UseListedAmount) Then
-				ProtectedSelfHolder040.Invoke(Me.txtAmount, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204580)))), StringTable2.GetString(9062)))
+				ProtectedSelfHolder040.Invoke(Me.txtAmount, SlotHolder026.Apply(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204580)))), StringTable2.GetString(9062)))
 			Else
 				' When the listed amount is not used, the amount is computed from several cells of
 				' the same row instead of being copied from one.
-				ProtectedSelfHolder040.Invoke(Me.txtAmount, AmountToTextConverter.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204584)))) * ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204588)))) / ResourceReader.ReadDouble(204592) * LeadingNumberReader.Invoke(BoxedValueCopier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204600)))))))
+				ProtectedSelfHolder040.Invoke(Me.txtAmount, AmountToTextConverter.Invoke(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204584)))) * ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204588)))) / ResourceReader.ReadDouble(204592) * LeadingNumberReader.Invoke(BoxedValueCopier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204600)))))))
 			End If
 			' Net amount adds the text already placed in txtAmount, so txtAmount must be filled
 			' first on both branches.
-			ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Apply(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204604)))) + DoubleConverter.Apply(TextConverter.Invoke(Me.txtAmount)), StringTable2.GetString(9062)))
+			ProtectedSelfHolder040.Invoke(Me.txtNetAmount, SlotHolder026.Apply(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(detailForm.ItemsGrid), _rowCount)), ResourceReader.ReadInt32(204604)))) + DoubleConverter.Apply(TextConverter.Invoke(Me.txtAmount)), StringTable2.GetString(9062)))
 			detailForm = InvoiceDetailFormHolder.Form
 			' The total is parsed back from the formatted net amount text, so the total uses the
 			' formatted value of each line.

@@ -75,9 +75,9 @@ Partial Public Class arReceiptA407
         If Me._currentPage > Me._totalPages Then
             ' The flag passed is the table value compared with zero, so any nonzero entry counts
             ' as true.
-            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.ReadInt32(208040) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ConstantTable.ReadInt32(208040) <> 0)
         Else
-            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.ReadInt32(208044) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ConstantTable.ReadInt32(208044) <> 0)
         End If
     End Sub
 

@@ -31,21 +31,21 @@ Partial Public Class arReceiptA409
                 End If
             End If
             ' Quantity, rate, tax and amount all use the same format entry.
-            Support.ProtectedSelfHolder040.Apply(txtQuantity, Support.SlotHolder026.Invoke(Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215388)))), Support.StringTable2.GetString(9062)))
+            Support.ProtectedSelfHolder040.Apply(txtQuantity, Support.SlotHolder026.Invoke(Support.ValueToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215388)))), Support.StringTable2.GetString(9062)))
             Support.ProtectedSelfHolder040.Apply(txtUnit, Support.SelfHolder042.Invoke(Support.SharedHolder062.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215392))))))
         End With
         blnOption = Support.BoolConverter.Apply(Support.ReportContext.ActiveDocument.InvoiceForm.ShowRates)
         If blnOption Then
             With Support.ReportContext.ActiveDocument.InvoiceForm
-                Support.ProtectedSelfHolder040.Apply(txtRate, Support.SlotHolder026.Invoke(Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215396)))), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Apply(txtRate, Support.SlotHolder026.Invoke(Support.ValueToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215396)))), Support.StringTable2.GetString(9062)))
                 ' ShowTax is read only when rates are shown.
                 blnOption = Support.CheckedStateReader.Invoke(Support.ReportContext.ActiveDocument.InvoiceForm.ShowTax)
                 If blnOption Then
-                    Support.ProtectedSelfHolder040.Apply(txtTax, Support.SlotHolder026.Invoke(Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215400)))), Support.StringTable2.GetString(9062)))
+                    Support.ProtectedSelfHolder040.Apply(txtTax, Support.SlotHolder026.Invoke(Support.ValueToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215400)))), Support.StringTable2.GetString(9062)))
                 Else
                     Support.ProtectedSelfHolder040.Apply(txtTax, Support.SharedHolder062.Invoke(Support.TextConcatenator.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215404))), Support.StringTable2.GetString(10647))))
                 End If
-                Support.ProtectedSelfHolder040.Apply(txtAmount, Support.SlotHolder026.Invoke(Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215408)))), Support.StringTable2.GetString(9062)))
+                Support.ProtectedSelfHolder040.Apply(txtAmount, Support.SlotHolder026.Invoke(Support.ValueToDoubleConverter.Invoke(Support.CellValueReader.Apply(Support.InstanceHolder104.Apply(Support.InstanceHolder134.Apply(Support.NoddyHolder.Apply(Support.Holder41.Apply(.Grid), _lineIndex)), Support.ResourceReader.ReadInt32(215408)))), Support.StringTable2.GetString(9062)))
             End With
             ' The total is parsed back from the formatted amount text, so a change to that format
             ' also changes what gets added. Rows printed with rates hidden add nothing.

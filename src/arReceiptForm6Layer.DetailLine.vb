@@ -32,15 +32,15 @@ Partial Public Class arReceiptForm6Layer
         If BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceForm.ShowPrices) Then
 
             With ReportContext.ActiveDocument.InvoiceForm
-                ProtectedSelfHolder040.Invoke(Me.txtPrice, SlotHolder026.Call(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222912)))), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(Me.txtPrice, SlotHolder026.Call(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222912)))), StringTable2.GetString(9062)))
 
                 If CheckedStateReader.Invoke(ReportContext.ActiveDocument.InvoiceForm.ShowDiscount) Then
-                    ProtectedSelfHolder040.Invoke(Me.txtDiscount, SlotHolder026.Call(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222916)))), StringTable2.GetString(9062)))
+                    ProtectedSelfHolder040.Invoke(Me.txtDiscount, SlotHolder026.Call(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222916)))), StringTable2.GetString(9062)))
                 Else
                     ProtectedSelfHolder040.Invoke(Me.txtDiscount, SharedHolder062.Call(TextConcatenator.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222920))), StringTable2.GetString(10647))))
                 End If
 
-                ProtectedSelfHolder040.Invoke(Me.txtTotal, SlotHolder026.Call(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222924)))), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(Me.txtTotal, SlotHolder026.Call(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(.grdItems), _rowCount)), ResourceReader.ReadInt32(222924)))), StringTable2.GetString(9062)))
             End With
 
             ' Sums the line total after it is formatted into txtTotal, so the sum uses the text as

@@ -14,9 +14,9 @@ Partial Public Class arReceiptNormal3
 		' Checked on every fetch, so each fetch's EOF flag follows from how many rows came before
 		' it compared with the MaxRows limit.
 		If _detailCount > Support.RowCountReader.GetLimit(Support.ReportContext.ActiveDocument.Settings.MaxRows) Then
-			Support.FetchHelper.SetEof(b, Support.ConstantTable.ReadInt32(233584) <> 0)
+			Support.FetchEofSetter.Invoke(b, Support.ConstantTable.ReadInt32(233584) <> 0)
 		Else
-			Support.FetchHelper.SetEof(b, Support.ConstantTable.ReadInt32(233588) <> 0)
+			Support.FetchEofSetter.Invoke(b, Support.ConstantTable.ReadInt32(233588) <> 0)
 		End If
 	End Sub
 

@@ -311,10 +311,10 @@ Partial Public Class arReceiptTax5x9
         blnCheck = If(SlotHolder106.Apply(Holder045.Invoke(frm.txtRemarks), "", ConstantTable.ReadInt32(237792) <> 0) = ConstantTable.ReadInt32(237796), 1, 0) = ConstantTable.ReadInt32(237800)
         If blnCheck Then
             ' This call sets lblRemarks on the invoice form, not a control on the report.
-            VisibleStateSetter.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237804) <> 0)
+            ControlVisibilitySetter.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237804) <> 0)
             ProtectedSelfHolder040.Invoke(txtRemarks, DayHolder.Apply("", Holder045.Invoke(frm.txtRemarks)))
         Else
-            VisibleStateSetter.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237808) <> 0)
+            ControlVisibilitySetter.Invoke(frm.lblRemarks, ConstantTable.ReadInt32(237808) <> 0)
         End If
 
         ' The value and its label each read their own constant. Keep the pair in step when

@@ -29,21 +29,21 @@ Partial Public Class arReceiptTaxA4
                 ProtectedSelfHolder040.Invoke(Me.TextBox41, InstanceHolder095.Execute(TextConverter.Invoke(Me.TextBox41), StringTable2.GetString(130359), SelfHolder042.Execute(SharedHolder062.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(frm._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241092)))))))
             End If
         End If
-        ProtectedSelfHolder040.Invoke(Me.TextBox40, SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(frm._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241096)))), StringTable2.GetString(9062)))
+        ProtectedSelfHolder040.Invoke(Me.TextBox40, SlotHolder026.Execute(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(frm._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241096)))), StringTable2.GetString(9062)))
         ProtectedSelfHolder040.Invoke(Me.TextBox42, SelfHolder042.Execute(SharedHolder062.Execute(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(frm._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241100))))))
         frm = InvoiceDetailFormHolder.Form
         flag = BoolConverter.Invoke(ReportContext.ActiveDocument.InvoiceDetail.chkShowPrices)
         If flag Then
             Invoice = ReportContext.ActiveDocument.InvoiceDetail
-            ProtectedSelfHolder040.Invoke(Me.TextBox43, SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241104)))), StringTable2.GetString(9062)))
+            ProtectedSelfHolder040.Invoke(Me.TextBox43, SlotHolder026.Execute(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241104)))), StringTable2.GetString(9062)))
             ' The tax option picks which grid cell, and which conversion, fills TextBox44.
             flag = CheckedStateReader.Invoke(ReportContext.ActiveDocument.InvoiceDetail._vatIncludeCheckBox)
             If flag Then
-                ProtectedSelfHolder040.Invoke(Me.TextBox44, SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241108)))), StringTable2.GetString(9062)))
+                ProtectedSelfHolder040.Invoke(Me.TextBox44, SlotHolder026.Execute(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241108)))), StringTable2.GetString(9062)))
             Else
                 ProtectedSelfHolder040.Invoke(Me.TextBox44, SharedHolder062.Execute(TextConcatenator.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241112))), StringTable2.GetString(10647))))
             End If
-            ProtectedSelfHolder040.Invoke(Me.TextBox45, SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241116)))), StringTable2.GetString(9062)))
+            ProtectedSelfHolder040.Invoke(Me.TextBox45, SlotHolder026.Execute(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Invoice._dataGridView), _lastRowIndex)), ResourceReader.ReadInt32(241116)))), StringTable2.GetString(9062)))
             Invoice = InvoiceDetailFormHolder.Form
             ' Adds the amount as printed in TextBox45, so it must come after that box is set.
             ' Lines with hidden prices add nothing to the total.

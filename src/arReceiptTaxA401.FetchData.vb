@@ -26,9 +26,9 @@ Partial Public Class arReceiptTaxA401
         ' Once the running index passes _pageCount, the first table flag is passed on instead of
         ' the second, which is how the feed is ended after the last row.
         If _lastRowIndex > _pageCount Then
-            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(244564) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ConstantTable.ReadInt32(244564) <> 0)
         Else
-            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(244568) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ConstantTable.ReadInt32(244568) <> 0)
         End If
     End Sub
 

@@ -13,9 +13,9 @@ Partial Public Class arReceiptTaxA403
         ' Rows counted past _pageLimit take one stored EOF flag and the rest take the
         ' other; a nonzero value means true.
         If _pageIndex > _pageLimit Then
-            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(252004) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ConstantTable.ReadInt32(252004) <> 0)
         Else
-            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(252008) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ConstantTable.ReadInt32(252008) <> 0)
         End If
     End Sub
 

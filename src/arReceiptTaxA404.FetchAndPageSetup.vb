@@ -16,9 +16,9 @@ Partial Public Class arReceiptTaxA404
         ' Only a count strictly greater than _rowLimit takes the first branch; equal counts still
         ' take the second.
         If _pageIndex > _rowLimit Then
-            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.ReadInt32(256424) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ConstantTable.ReadInt32(256424) <> 0)
         Else
-            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.ReadInt32(256428) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ConstantTable.ReadInt32(256428) <> 0)
         End If
     End Sub
 

@@ -31,9 +31,9 @@ Partial Public Class arReceiptTaxA405
         If _pageNumber > _pageCount Then
             ' Each branch passes a flag that is true when its table entry is non-zero. The entries
             ' are read again on every fetch.
-            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(260216) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ConstantTable.ReadInt32(260216) <> 0)
         Else
-            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(260220) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ConstantTable.ReadInt32(260220) <> 0)
         End If
     End Sub
 

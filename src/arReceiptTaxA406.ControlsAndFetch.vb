@@ -60,9 +60,9 @@ Partial Public Class arReceiptTaxA406
         If _invoiceNumber > _sourceIndex Then
             ' Only whether the table entry is nonzero reaches e, so each branch always passes a
             ' fixed Boolean.
-            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(263848) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ConstantTable.ReadInt32(263848) <> 0)
         Else
-            Support.FetchHelper.SetEof(e, Support.ConstantTable.ReadInt32(263852) <> 0)
+            Support.FetchEofSetter.Invoke(e, Support.ConstantTable.ReadInt32(263852) <> 0)
         End If
     End Sub
 

@@ -50,9 +50,9 @@ Partial Public Class arReceiptTaxA408
         ' Fetches past _recordCount take one EOF flag and the rest take the other; the flag
         ' is whether the table value is non-zero.
         If _pageNumber > _recordCount Then
-            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.GetValue(270092) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ConstantTable.GetValue(270092) <> 0)
         Else
-            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.GetValue(270096) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ConstantTable.GetValue(270096) <> 0)
         End If
     End Sub
 

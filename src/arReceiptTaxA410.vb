@@ -66,9 +66,9 @@ Partial Public Class arReceiptTaxA410
         If _lineCount > _recordCount Then
             ' Each EOF flag is a table value tested against zero, so any nonzero entry
             ' gives True and only zero gives False.
-            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.ReadInt32(277152) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ConstantTable.ReadInt32(277152) <> 0)
         Else
-            Support.FetchHelper.SetEof(eArgs, Support.ConstantTable.ReadInt32(277156) <> 0)
+            Support.FetchEofSetter.Invoke(eArgs, Support.ConstantTable.ReadInt32(277156) <> 0)
         End If
 
     End Sub

@@ -296,12 +296,12 @@ Partial Public Class arReceiptTaxA5
         If check Then
             ' This toggles the panel on the invoice screen itself, not a control in the
             ' report.
-            VisibleStateSetter.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281688) <> 0)
+            ControlVisibilitySetter.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281688) <> 0)
             ProtectedSelfHolder040.Invoke(txtNarration, DayHolder.Call("", Holder045.Invoke(invoiceForm.txtNarration)))
         Else
             ' When there is no narration, txtNarration is not cleared and keeps whatever text
             ' it had.
-            VisibleStateSetter.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281692) <> 0)
+            ControlVisibilitySetter.Invoke(invoiceForm.pnlNarration, ResourceReader.ReadInt32(281692) <> 0)
         End If
         check = BoolConverter.Invoke(invoiceForm.chkShowReceiptDate)
         If check Then

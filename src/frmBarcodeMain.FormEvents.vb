@@ -137,7 +137,7 @@ Partial Public Class frmBarcodeMain
         Catch ex As Exception
             ' On any failure a message is shown and the form keeps running. Suggestions added
             ' before the failure stay in the list.
-            MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(4812), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(4816), MessageBoxIcon))
+            MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(Support.ConstantTable.ReadInt32(4812), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(4816), MessageBoxIcon))
         Finally
             ' The adapter, command and connection are passed on once the load ends, whether or
             ' not it succeeded. The loop above reads only the DataSet in memory.

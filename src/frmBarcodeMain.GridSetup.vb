@@ -60,7 +60,7 @@ Partial Class frmBarcodeMain
         CellAlignmentSetter.Invoke(HeaderCellStyleGetter.Invoke(HeaderCellGetter.Invoke(integerColumn)), CType(ResourceReader.ReadInt32(5048), DataGridViewContentAlignment))
         CellAlignmentSetter.Invoke(ColumnCellStyleGetter.Invoke(integerColumn), CType(ResourceReader.ReadInt32(5052), DataGridViewContentAlignment))
         ColumnReadOnlySetter.Invoke(integerColumn, ResourceReader.ReadInt32(5056) <> 0)
-        IntegerColumnMinimumSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5060))
+        IntegerColumnMinValueSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5060))
         IntegerColumnMaxValueSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5064))
         IntegerColumnIncrementSetter.Invoke(integerColumn, ResourceReader.ReadInt32(5068))
 
@@ -89,12 +89,12 @@ Partial Class frmBarcodeMain
         ColumnHeadersHeightSetter.Invoke(grid, ResourceReader.ReadInt32(5132))
         HeaderVisualStylesSetter.Invoke(grid, ResourceReader.ReadInt32(5136) <> 0)
         CellStyleBackColorSetter.Invoke(RowsDefaultCellStyleGetter.Invoke(grid), Color.Empty)
-        SummaryPanel.Invoke(AlternatingRowsStyleReader.Invoke(grid), SelectedItemBackColorGetter.Create())
+        SummaryPanel.Invoke(AlternatingRowsStyleReader.Invoke(grid), HighlightColorGetter.Create())
         CellStyleBackColorSetter.Invoke(DefaultCellStyleGetter.Invoke(grid), WhiteColorGetter.Invoke())
         CellForeColorSetter.Invoke(DefaultCellStyleGetter.Invoke(grid), BlackColorGetter.Invoke())
         AutoSizeColumnsModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(5140), DataGridViewAutoSizeColumnsMode))
         ColumnAutoResizer.Invoke(grid)
-        SummaryPanel.Invoke(RowHeadersCellStyleGetter.Invoke(grid), SelectionColorGetter.Create())
+        SummaryPanel.Invoke(RowHeadersCellStyleGetter.Invoke(grid), HighlightColorGetter.Create())
 
         Dim cellStyle As DataGridViewCellStyle = ColumnHeadersStyleGetter.Invoke(grid)
         SummaryPanel.Invoke(cellStyle, HighlightColorGetter.Create())

@@ -48,7 +48,7 @@ Partial Public Class frmBarcodeMain
             dtSettings = DataTableHolder.Value
             ' The dataset and adapter are released before the row loop. An early exit from the
             ' loop then leaves neither behind.
-            ResourceDisposer.Invoke(DatabaseModule.DataSet)
+            ObjectDisposer.Invoke(DatabaseModule.DataSet)
             ObjectDisposer.Invoke(DatabaseModule.Adapter)
             ' Every grid row is checked before anything is built. The first row whose cell is
             ' empty shows a message and ends the handler, so no layout is built and the panel
@@ -57,7 +57,7 @@ Partial Public Class frmBarcodeMain
                 blnCheck = ValuesEqualChecker.Invoke(CellValueReader.Run(InstanceHolder104.Run(InstanceHolder134.Run(NoddyHolder.Run(Holder41.Run(grdPrintItem), intRow)), ResourceReader.ReadInt32(5412))), "", ResourceReader.ReadInt32(5416) <> 0)
                 If blnCheck Then
                     ' The message shows intRow plus an offset, not the raw loop index.
-                    MessageBoxPrompter.Invoke(InstanceHolder095.Invoke(StringTable2.GetString(10830), SelfHolder007.Invoke(intRow + ResourceReader.ReadInt32(5420)), StringTable2.GetString(10887)), StringTable2.GetString(3688), ResourceReader.ReadInt32(5424), ResourceReader.ReadInt32(5428))
+                    MessageBoxShower.Invoke(InstanceHolder095.Invoke(StringTable2.GetString(10830), SelfHolder007.Invoke(intRow + ResourceReader.ReadInt32(5420)), StringTable2.GetString(10887)), StringTable2.GetString(3688), ResourceReader.ReadInt32(5424), ResourceReader.ReadInt32(5428))
                     Exit Sub
                 End If
             Next
@@ -85,7 +85,7 @@ Partial Public Class frmBarcodeMain
             Catch ex As Exception
                 ' A failure while building a layout is only shown. Execution continues to the
                 ' panel switch.
-                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
+                MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(5436), ResourceReader.ReadInt32(5440))
             End Try
             ' This runs after the Try whether or not building the layout failed.
             ControlTabSelector.Invoke(pnlMain, btnPrint)
@@ -101,7 +101,7 @@ Partial Public Class frmBarcodeMain
 
     Private Sub ApplyFormDefaults(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ObjectDisposer.Invoke(Me)
-        FormRedrawer.Invoke(Me)
+        FormRefresher.Invoke(Me)
     End Sub
 
     Private Sub ConfigureStandardMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemA4.Click
@@ -110,9 +110,9 @@ Partial Public Class frmBarcodeMain
         ' match a case in PrintBarcodes, or nothing is printed.
         ConfigLevel = CByte(ResourceReader.ReadInt32(5444))
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5448) <> 0)
-        VisibleStateSetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5452) <> 0)
+        ControlVisibilitySetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5452) <> 0)
         Holder029.Run(chkXAlignment, ResourceReader.ReadInt32(5456) <> 0)
-        VisibleStateSetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5460) <> 0)
+        ControlVisibilitySetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5460) <> 0)
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5464) <> 0)
         Holder029.Run(chkYAlignment, ResourceReader.ReadInt32(5468) <> 0)
         Holder029.Run(lblPosition, ResourceReader.ReadInt32(5472) <> 0)
@@ -123,9 +123,9 @@ Partial Public Class frmBarcodeMain
         ConfigLevel = CByte(ResourceReader.ReadInt32(5476))
         ControlTextSetter.Invoke(lblMode, StringTable2.GetString(10991))
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5480) <> 0)
-        VisibleStateSetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5484) <> 0)
+        ControlVisibilitySetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5484) <> 0)
         Holder029.Run(chkXAlignment, ResourceReader.ReadInt32(5488) <> 0)
-        VisibleStateSetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5492) <> 0)
+        ControlVisibilitySetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5492) <> 0)
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5496) <> 0)
         Dim cmbTarget As System.Windows.Forms.ComboBox = cmbAlignment
         Dim ptLocation As System.Drawing.Point
@@ -145,7 +145,7 @@ Partial Public Class frmBarcodeMain
         ConfigLevel = CByte(ResourceReader.ReadInt32(5520))
         ControlTextSetter.Invoke(lblMode, StringTable2.GetString(6474))
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5524) <> 0)
-        ' Unlike the other modes, this one does not call VisibleStateSetter on chkXAlignment
+        ' Unlike the other modes, this one does not call ControlVisibilitySetter on chkXAlignment
         ' or cmbAlignment. Those settings carry over from the previous mode.
         Holder029.Run(chkXAlignment, ResourceReader.ReadInt32(5528) <> 0)
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5532) <> 0)
@@ -160,9 +160,9 @@ Partial Public Class frmBarcodeMain
         ConfigLevel = CByte(ResourceReader.ReadInt32(5548))
         ControlTextSetter.Invoke(lblMode, StringTable2.GetString(11038))
         Holder029.Run(lblAlignment, ResourceReader.ReadInt32(5552) <> 0)
-        VisibleStateSetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5556) <> 0)
+        ControlVisibilitySetter.Invoke(chkXAlignment, ResourceReader.ReadInt32(5556) <> 0)
         Holder029.Run(chkXAlignment, ResourceReader.ReadInt32(5560) <> 0)
-        VisibleStateSetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5564) <> 0)
+        ControlVisibilitySetter.Invoke(cmbAlignment, ResourceReader.ReadInt32(5564) <> 0)
         Holder029.Run(cmbAlignment, ResourceReader.ReadInt32(5568) <> 0)
         Dim cmbTarget As System.Windows.Forms.ComboBox = cmbAlignment
         Dim ptLocation As System.Drawing.Point
@@ -186,6 +186,6 @@ Partial Public Class frmBarcodeMain
     Private Sub ApplyFormSettingsOnShown(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Same steps as ApplyFormDefaults. Change both together.
         ObjectDisposer.Invoke(Me)
-        FormRedrawer.Invoke(Me)
+        FormRefresher.Invoke(Me)
     End Sub
 End Class

@@ -51,7 +51,7 @@ Partial Public Class frmBarcodeMain
                     ' This early return skips the shared cleanup at the end, so the reader and
                     ' command are released here before leaving.
                     If If(RowCountReader.GetLimit(dgvMain) < ResourceReader.ReadInt32(5200), 1, 0) = ResourceReader.ReadInt32(5204) Then
-                        Dim answer As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(9079), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(5208), MessageBoxButtons), CType(ResourceReader.ReadInt32(5212), MessageBoxIcon))
+                        Dim answer As DialogResult = MessageBoxShower.Invoke(StringTable2.GetString(9079), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(5208), MessageBoxButtons), CType(ResourceReader.ReadInt32(5212), MessageBoxIcon))
                         ReaderCloser.Invoke(DatabaseModule.Reader)
                         ObjectDisposer.Invoke(cmd)
                         TextResetter.Invoke(Txt_ScanCode)

@@ -39,7 +39,7 @@ Partial Class frmCashDetail
         ColumnHeadersHeightSizeModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(10428), DataGridViewColumnHeadersHeightSizeMode))
         AutoSizeColumnsModeSetter.Invoke(grid, CType(ResourceReader.ReadInt32(10432), DataGridViewAutoSizeColumnsMode))
         ColumnAutoResizer.Invoke(grid)
-        Support.SummaryPanel.Run(RowHeadersCellStyleGetter.Invoke(grid), SelectionColorGetter.Create())
+        Support.SummaryPanel.Run(RowHeadersCellStyleGetter.Invoke(grid), HighlightColorGetter.Create())
         Dim headerStyle As DataGridViewCellStyle = ColumnHeadersStyleGetter.Invoke(grid)
         Support.SummaryPanel.Run(headerStyle, HighlightColorGetter.Create())
         SelectionForeColorSetter.Invoke(headerStyle, BlackColorGetter.Invoke())

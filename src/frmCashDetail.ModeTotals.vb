@@ -22,19 +22,19 @@ Partial Public Class frmCashDetail
 
         While rowIndex <= lastRow
 
-            lineAmount = Support.ObjectToDoubleConverter.Invoke(Support.ObjectMultiplier.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10920))), Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10924)))))
+            lineAmount = Support.ValueToDoubleConverter.Invoke(Support.ObjectMultiplier.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10920))), Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10924)))))
             totalAmount += lineAmount
 
             If Support.CheckedStateReader.Invoke(chkOption) Then
                 Support.CellValueSetter.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10928)), Support.ValueSubtractor.Invoke(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10932)))))
-                totalBase += Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10936))))
-                totalTax += Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10940))))
+                totalBase += Support.ValueToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10936))))
+                totalTax += Support.ValueToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10940))))
             Else
-                deduction = Support.ObjectToDoubleConverter.Invoke(Support.ObjectDivider.Invoke(Support.ObjectMultiplier.Invoke(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10944)))), Support.ConstantTable.ReadInt32(10948)))
+                deduction = Support.ValueToDoubleConverter.Invoke(Support.ObjectDivider.Invoke(Support.ObjectMultiplier.Invoke(lineAmount, Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10944)))), Support.ConstantTable.ReadInt32(10948)))
                 ' The line's own cell gets its amount minus its deduction, before the base cell is
                 ' read on the next line.
                 Support.CellValueSetter.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10952)), lineAmount - deduction)
-                totalBase += Support.ObjectToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10956))))
+                totalBase += Support.ValueToDoubleConverter.Invoke(Support.CellValueReader.Invoke(Support.InstanceHolder104.Invoke(Support.InstanceHolder134.Invoke(Support.NoddyHolder.Invoke(Support.Holder41.Invoke(grdDetail), rowIndex)), Support.ConstantTable.ReadInt32(10956))))
                 totalDeduction += deduction
             End If
 
@@ -83,12 +83,12 @@ Partial Public Class frmCashDetail
                 Support.SlotHolder075.Invoke(txtNetAmount, Support.SlotHolder026.Call(netValue + Support.DoubleConverter.Call(Support.Holder045.Invoke(txtAdjustment)), Support.StringTable2.GetString(9062)))
                 ' lblNetAmount mirrors txtNetAmount and is updated in modes 1 to 3 only, never in
                 ' mode 0.
-                Support.ControlTextWriter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
+                Support.ControlTextSetter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
 
             Case 2
                 Support.SlotHolder075.Invoke(txtAdjustment, Support.SlotHolder026.Call((totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount))) * Support.LeadingNumberParser.Invoke(Support.Holder045.Invoke(txtPercent)) / Support.ConstantTable.ReadDouble(11024), Support.StringTable2.GetString(9062)))
                 Support.SlotHolder075.Invoke(txtNetAmount, Support.SlotHolder026.Call(totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount)) + Support.DoubleConverter.Call(Support.Holder045.Invoke(txtAdjustment)), Support.StringTable2.GetString(9062)))
-                Support.ControlTextWriter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
+                Support.ControlTextSetter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
 
             Case 3
                 ' This value is overwritten on the next line before it is used.
@@ -100,7 +100,7 @@ Partial Public Class frmCashDetail
                 ' the net is built from the displayed gross.
                 grossValue = Support.DoubleConverter.Call(Support.SlotHolder026.Call(totalBase - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtRateAmount)), Support.StringTable2.GetString(9062)))
                 Support.SlotHolder075.Invoke(txtNetAmount, Support.SlotHolder026.Call(grossValue - Support.DoubleConverter.Call(Support.Holder045.Invoke(txtAdjustment)), Support.StringTable2.GetString(9062)))
-                Support.ControlTextWriter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
+                Support.ControlTextSetter.Invoke(lblNetAmount, Support.SlotHolder026.Call(Support.DoubleConverter.Call(Support.Holder045.Invoke(txtNetAmount)), Support.StringTable2.GetString(9062)))
 
         End Select
 

@@ -72,7 +72,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12380)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12384)) = AmountToTextConverter.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtCashOut)))
                 parts(ResourceReader.ReadInt32(12388)) = StringTable2.GetString(22544)
-                parts(ResourceReader.ReadInt32(12392)) = FlagTextConverter.Invoke(GetFlagFromDataBase())
+                parts(ResourceReader.ReadInt32(12392)) = ByteToTextConverter.Invoke(GetFlagFromDataBase())
                 parts(ResourceReader.ReadInt32(12396)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12400)) = SelfHolder007.Invoke(TextToIntegerConverter.Invoke(Holder045.Invoke(txtCount)))
                 parts(ResourceReader.ReadInt32(12404)) = StringTable2.GetString(22544)
@@ -90,7 +90,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12456)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12460)) = SlotHolder026.Invoke(InstanceHolder115.Invoke(dtpEntryDate), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12464)) = StringTable2.GetString(22553)
-                parts(ResourceReader.ReadInt32(12468)) = FlagTextConverter.Invoke(GetCheckBoxFlag(chkStatus))
+                parts(ResourceReader.ReadInt32(12468)) = ByteToTextConverter.Invoke(GetCheckBoxFlag(chkStatus))
                 parts(ResourceReader.ReadInt32(12472)) = StringTable2.GetString(22544)
                 parts(ResourceReader.ReadInt32(12476)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtRemarks)), "'", "''")
                 parts(ResourceReader.ReadInt32(12480)) = StringTable2.GetString(22639)
@@ -127,7 +127,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12592)) = StringTable2.GetString(23038)
                 parts(ResourceReader.ReadInt32(12596)) = AmountToTextConverter.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtCashOut)))
                 parts(ResourceReader.ReadInt32(12600)) = StringTable2.GetString(23071)
-                parts(ResourceReader.ReadInt32(12604)) = FlagTextConverter.Invoke(GetFlagFromDataBase())
+                parts(ResourceReader.ReadInt32(12604)) = ByteToTextConverter.Invoke(GetFlagFromDataBase())
                 parts(ResourceReader.ReadInt32(12608)) = StringTable2.GetString(23112)
                 parts(ResourceReader.ReadInt32(12612)) = SelfHolder007.Invoke(TextToIntegerConverter.Invoke(Holder045.Invoke(txtCount)))
                 parts(ResourceReader.ReadInt32(12616)) = StringTable2.GetString(23159)
@@ -145,7 +145,7 @@ Partial Public Class frmCashDetail
                 parts(ResourceReader.ReadInt32(12668)) = StringTable2.GetString(23465)
                 parts(ResourceReader.ReadInt32(12672)) = SlotHolder026.Invoke(InstanceHolder115.Invoke(dtpEntryDate), StringTable2.GetString(22572))
                 parts(ResourceReader.ReadInt32(12676)) = StringTable2.GetString(23496)
-                parts(ResourceReader.ReadInt32(12680)) = FlagTextConverter.Invoke(GetCheckBoxFlag(chkStatus))
+                parts(ResourceReader.ReadInt32(12680)) = ByteToTextConverter.Invoke(GetCheckBoxFlag(chkStatus))
                 parts(ResourceReader.ReadInt32(12684)) = StringTable2.GetString(23573)
                 parts(ResourceReader.ReadInt32(12688)) = Replace(SelfHolder042.Invoke(Holder045.Invoke(txtRemarks)), "'", "''")
                 parts(ResourceReader.ReadInt32(12692)) = StringTable2.GetString(23602)
@@ -233,7 +233,7 @@ Partial Public Class frmCashDetail
             For updateIndex = ResourceReader.ReadInt32(12856) To RowCountReader.GetLimit(grdDetails) - ResourceReader.ReadInt32(12860) Step ResourceReader.ReadInt32(12904)
                 parts = StringArrayFactory.CreateStringArray(ResourceReader.ReadInt32(12864))
                 parts(ResourceReader.ReadInt32(12868)) = StringTable2.GetString(24777)
-                parts(ResourceReader.ReadInt32(12872)) = AmountToTextConverter.Invoke(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12876)))) - (ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12880)))) - ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12884))))))
+                parts(ResourceReader.ReadInt32(12872)) = AmountToTextConverter.Invoke(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12876)))) - (ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12880)))) - ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12884))))))
                 parts(ResourceReader.ReadInt32(12888)) = StringTable2.GetString(24358)
                 parts(ResourceReader.ReadInt32(12892)) = SlotHolder009.Invoke(ValueToLongConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(grdDetails), updateIndex)), ResourceReader.ReadInt32(12896)))))
                 parts(ResourceReader.ReadInt32(12900)) = ""
@@ -249,7 +249,7 @@ Partial Public Class frmCashDetail
             ControlTagSetter.Invoke(txtDescription, "")
         Catch ex As Exception
             If DatabaseModule.Reader IsNot Nothing AndAlso Not DatabaseModule.Reader.IsClosed Then ReaderCloser.Invoke(DatabaseModule.Reader)
-            MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(12916), MessageBoxButtons), CType(ResourceReader.ReadInt32(12920), MessageBoxIcon))
+            MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(12916), MessageBoxButtons), CType(ResourceReader.ReadInt32(12920), MessageBoxIcon))
         End Try
     End Sub
 End Class

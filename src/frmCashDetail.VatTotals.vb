@@ -38,7 +38,7 @@ Partial Public Class frmCashDetail
         ' The starting value given to iLoop above is always replaced by this loop's own start
         ' value.
         For iLoop = ResourceReader.ReadInt32(11232) To GridRowCountReader.Invoke(Holder41.Invoke(dgvItems)) - ResourceReader.ReadInt32(11236) Step ResourceReader.ReadInt32(11280)
-            dOriginalAmount = ObjectToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11240))),
+            dOriginalAmount = ValueToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11240))),
                                                                                                                    CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11244)))))
             ' Gross is summed before any discount, so it stays the undiscounted total whichever
             ' discount mode is active.
@@ -54,15 +54,15 @@ Partial Public Class frmCashDetail
                 ' rather than recomputed here.
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11248)),
                                                                          ValueSubtractor.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11252)))))
-                dNetPayableAmount += ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11256))))
-                dItemDiscountTotal += ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11260))))
+                dNetPayableAmount += ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11256))))
+                dItemDiscountTotal += ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11260))))
             Else
                 ' Without per-item discounts, the discount is derived from the original amount and
                 ' a row cell. The line amount cell is set to the original amount minus that
                 ' discount.
-                dDiscountAmount = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11264)))), ResourceReader.ReadInt32(11268)))
+                dDiscountAmount = ValueToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(dOriginalAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11264)))), ResourceReader.ReadInt32(11268)))
                 CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11272)), dOriginalAmount - dDiscountAmount)
-                dNetPayableAmount += ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11276))))
+                dNetPayableAmount += ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvItems), iLoop)), ResourceReader.ReadInt32(11276))))
                 ' Only this branch adds to dDiscountTotal. The other branch adds to
                 ' dItemDiscountTotal, so exactly one of them grows on each pass.
                 dDiscountTotal += dDiscountAmount
@@ -95,7 +95,7 @@ Partial Public Class frmCashDetail
                 ' be filled first.
                 SlotHolder075.Invoke(txtVatAmount, StringTable2.GetString(10638))
                 SlotHolder075.Invoke(txtNetAmount, SlotHolder026.Invoke(dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount)) + DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
-                ControlTextWriter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
+                ControlTextSetter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
 
             Case 1
                 ' Always overwritten on the next line.
@@ -111,13 +111,13 @@ Partial Public Class frmCashDetail
                 ' VAT.
                 dBaseAmount = DoubleConverter.Invoke(SlotHolder026.Invoke(dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount)) - DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
                 SlotHolder075.Invoke(txtNetAmount, SlotHolder026.Invoke(dBaseAmount + DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
-                ControlTextWriter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
+                ControlTextSetter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
 
             Case 2
                 ' This mode adds VAT on top of the amount after cash discount.
                 SlotHolder075.Invoke(txtVatAmount, SlotHolder026.Invoke((dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount))) * LeadingNumberParser.Invoke(Holder045.Invoke(txtVatPercent)) / ResourceReader.ReadDouble(11340), StringTable2.GetString(9062)))
                 SlotHolder075.Invoke(txtNetAmount, SlotHolder026.Invoke(dNetPayableAmount - DoubleConverter.Invoke(Holder045.Invoke(txtCashDiscountAmount)) + DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
-                ControlTextWriter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
+                ControlTextSetter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
 
             Case 3
                 ' Always overwritten on the next line.
@@ -135,7 +135,7 @@ Partial Public Class frmCashDetail
                 ' In this mode the VAT is subtracted from the amount after cash discount, so the
                 ' net shown ends up below that amount.
                 SlotHolder075.Invoke(txtNetAmount, SlotHolder026.Invoke(dInclusiveAmount - DoubleConverter.Invoke(Holder045.Invoke(txtVatAmount)), StringTable2.GetString(9062)))
-                ControlTextWriter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
+                ControlTextSetter.Invoke(lblNetAmount, SlotHolder026.Invoke(DoubleConverter.Invoke(Holder045.Invoke(txtNetAmount)), StringTable2.GetString(9062)))
         End Select
 
     End Sub

@@ -16,7 +16,7 @@ Partial Public Class frmCashMain
         If bFlag Then
         Else
             GridBinder.Invoke(grdLoadBook, BuildSummaryTable(CByte(ResourceReader.ReadInt32(15692))))
-            FormUpdater.Invoke(Me)
+            FormRefresher.Invoke(Me)
             ' When the grid check matches, the handler exits after rebinding, so no group
             ' summaries are added.
             bFlag = (ViewRowCountReader.Invoke(grdViewLoadBook) = ResourceReader.ReadInt32(15696))
@@ -49,7 +49,7 @@ Partial Public Class frmCashMain
     Private Sub OnReloadClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSort.Click
         GridBinder.Invoke(grdLoadBook, BuildCashTable())
         ConfigureGridColumns()
-        FormUpdater.Invoke(Me)
+        FormRefresher.Invoke(Me)
     End Sub
 
     Private Sub OnDeleteClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles itemDelete.Click
@@ -69,7 +69,7 @@ Partial Public Class frmCashMain
             bFlag = AppFlags.IsQuietMode
             ' In quiet mode only a message box is shown and the cash day is not closed.
             If bFlag Then
-                Dim rs As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(15728), MessageBoxButtons), CType(ResourceReader.ReadInt32(15732), MessageBoxIcon))
+                Dim rs As DialogResult = MessageBoxShower.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(15728), MessageBoxButtons), CType(ResourceReader.ReadInt32(15732), MessageBoxIcon))
             Else
                 Try
                     ' The id and the close date are read from the same grid row, so the date in
@@ -122,7 +122,7 @@ Partial Public Class frmCashMain
                             ModalDialogShower.Invoke(ReportContext.ActiveDocument.CompletedPrompt)
                         End If
                         GridViewRowDeleter.Invoke(grdViewLoadBook, FocusedRowHandleReader.Invoke(grdViewLoadBook))
-                        ControlTextWriter.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(ViewRowCountReader.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
+                        ControlTextSetter.Invoke(lblStatus, InstanceHolder095.Run(StringTable2.GetString(29531), SelfHolder007.Run(ViewRowCountReader.Invoke(grdViewLoadBook)), StringTable2.GetString(29550)))
                         ' picStatus is placed from two values read off lblStatus plus a fixed
                         ' offset, so this must run after the label text is set.
                         ControlLeftSetter.Invoke(picStatus, ControlLeftReader.Invoke(lblStatus) + ControlWidthReader.Invoke(lblStatus) + ResourceReader.ReadInt32(15780))
@@ -130,7 +130,7 @@ Partial Public Class frmCashMain
                 Catch exc As Exception
                     ProjectErrorSetter.Invoke(exc)
                     ex = exc
-                    ErrorClearer.Invoke()
+                    ProjectErrorClearer.Execute()
                 End Try
             End If
         End If
@@ -146,7 +146,7 @@ Partial Public Class frmCashMain
         Else
             GridBinder.Invoke(grdLoadBook, BuildCashTable(CByte(ResourceReader.ReadInt32(15788))))
             ConfigureGridColumns2()
-            FormUpdater.Invoke(Me)
+            FormRefresher.Invoke(Me)
         End If
     End Sub
 

@@ -26,7 +26,7 @@ Partial Public Class frmCashMain
         Dim parts As String()
         If ViewRowCountReader.Invoke(CashGridView) = ResourceReader.ReadInt32(16332) Then Exit Sub
         If AppFlags.IsQuietMode Then
-            MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(16336), MessageBoxButtons), CType(ResourceReader.ReadInt32(16340), MessageBoxIcon))
+            MessageBoxShower.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(16336), MessageBoxButtons), CType(ResourceReader.ReadInt32(16340), MessageBoxIcon))
             Exit Sub
         End If
         Dim liste As Integer() = SelectedRowHandlesReader.Invoke(CashGridView)
@@ -47,7 +47,7 @@ Partial Public Class frmCashMain
             If If(rowHandle < ResourceReader.ReadInt32(16376), 1, 0) <> ResourceReader.ReadInt32(16380) Then Continue For
             recordId = ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(CashGridView, rowHandle, StringTable2.GetString(27322)))
             sql = InstanceHolder095.Apply(StringTable2.GetString(34316), SlotHolder009.Apply(recordId), StringTable2.GetString(34710))
-            If RecordCountReader.Invoke(_dataBase, sql) = ResourceReader.ReadInt32(16384) Then
+            If QueryRecordCounter.Invoke(_dataBase, sql) = ResourceReader.ReadInt32(16384) Then
                 DatabaseModule.SqlText = DayHolder.Apply(StringTable2.GetString(32243), SlotHolder009.Apply(recordId))
                 ' The shared connection is opened only conditionally; the command below depends on
                 ' it.
@@ -83,7 +83,7 @@ Partial Public Class frmCashMain
                 ' The grid row goes only after its database statements have run, and the count
                 ' label is then rebuilt from the grid.
                 GridViewRowDeleter.Invoke(CashGridView, rowHandle)
-                ControlTextWriter.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(ViewRowCountReader.Invoke(CashGridView)), StringTable2.GetString(29550)))
+                ControlTextSetter.Invoke(CountLabel, InstanceHolder095.Apply(StringTable2.GetString(29531), SelfHolder007.Apply(ViewRowCountReader.Invoke(CashGridView)), StringTable2.GetString(29550)))
                 ' This reads CountLabel's measures, so it must follow the text update above.
                 ControlLeftSetter.Invoke(CountSuffixLabel, ControlLeftReader.Invoke(CountLabel) + ControlWidthReader.Invoke(CountLabel) + ResourceReader.ReadInt32(16416))
             Else
@@ -92,7 +92,7 @@ Partial Public Class frmCashMain
         Next
         GridViewEndUpdater.Invoke(CashGridView)
         If SM > ResourceReader.ReadInt32(16432) Then
-            MessageBoxPrompter.Invoke(StringTable2.GetString(34773), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(16436), MessageBoxButtons), CType(ResourceReader.ReadInt32(16440), MessageBoxIcon))
+            MessageBoxShower.Invoke(StringTable2.GetString(34773), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(16436), MessageBoxButtons), CType(ResourceReader.ReadInt32(16440), MessageBoxIcon))
         End If
     End Sub
 

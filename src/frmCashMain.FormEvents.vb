@@ -10,7 +10,7 @@ Partial Public Class frmCashMain
         If DatabaseModule.IsLocked Then
             GridBinder.Attach(GridCash, LoadCashItems(ResourceReader.ReadInt32(14516) <> 0, DatabaseModule.LongValue))
             ConfigureGridColumns()
-            FormLayoutRefresher.Attach(Me)
+            LayoutPerformer.Invoke(Me)
         End If
         DatabaseModule.LongValue = ResourceReader.ReadInt32(14520)
         KeyPreviewSetter.Invoke(Me, ResourceReader.ReadInt32(14524) <> 0)
@@ -19,7 +19,7 @@ Partial Public Class frmCashMain
 
     Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ObjectDisposer.Invoke(Me)
-        FormRedrawer.Invoke(Me)
+        FormRefresher.Invoke(Me)
     End Sub
 
     Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -63,7 +63,7 @@ Partial Public Class frmCashMain
         FormBorderStyleSetter.Invoke(Me, CType(ResourceReader.ReadInt32(14588), System.Windows.Forms.FormBorderStyle))
         WindowCaptionSetter.Attach(Me, StringTable2.GetString(27277))
         DatabaseModule.IsLocked = ResourceReader.ReadInt32(14592) <> 0
-        ControlTextWriter.Invoke(TxtSearch, "")
+        ControlTextSetter.Invoke(TxtSearch, "")
         ' The value is the sum of two values taken from TxtSearch plus a fixed amount, so
         ' TxtSearch must be set up before this line.
         ControlLeftSetter.Invoke(ChkSearchProduct, ControlLeftReader.Invoke(TxtSearch) + ControlWidthReader.Invoke(TxtSearch) + ResourceReader.ReadInt32(14596))

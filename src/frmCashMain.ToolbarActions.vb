@@ -67,10 +67,10 @@ Partial Public Class frmCashMain
             ' The query text goes through the shared DatabaseModule.SqlText, which the next call
             ' reads, so it must be assigned first.
             DatabaseModule.SqlText = StringTable2.GetString(31633)
-            If RecordCountReader.Invoke(_dataBase, DatabaseModule.SqlText) > ResourceReader.ReadInt32(15524) Then
+            If QueryRecordCounter.Invoke(_dataBase, DatabaseModule.SqlText) > ResourceReader.ReadInt32(15524) Then
                 ' Returning here leaves IsDataLoaded and IsLocked untouched and the detail form
                 ' unopened.
-                MessageBoxPrompter.Invoke(StringTable2.GetString(31684), StringTable2.GetString(9311), ResourceReader.ReadInt32(15528), ResourceReader.ReadInt32(15532))
+                MessageBoxShower.Invoke(StringTable2.GetString(31684), StringTable2.GetString(9311), ResourceReader.ReadInt32(15528), ResourceReader.ReadInt32(15532))
                 Return
             End If
         End If
@@ -88,11 +88,11 @@ Partial Public Class frmCashMain
             If If(BoolConverter.Invoke(chkGroup), 1, 0) = ResourceReader.ReadInt32(15544) Then
                 GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15548) <> 0, ResourceReader.ReadInt32(15552)))
                 ConfigureGridColumns()
-                ControlLayoutRefresher.Invoke(Me)
+                LayoutPerformer.Invoke(Me)
             Else
                 GridBinder.Invoke(grdCash, LoadCashTable(ResourceReader.ReadInt32(15556) <> 0, ResourceReader.ReadInt32(15560)))
                 ConfigureCashGrid()
-                BoundWindowRefresher.Invoke(Me)
+                FormRefresher.Invoke(Me)
             End If
         Catch ex As Exception
             MessageBoxShower.Invoke(DayHolder.InvokeStatic(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15564), ResourceReader.ReadInt32(15568))
@@ -100,7 +100,7 @@ Partial Public Class frmCashMain
     End Sub
 
     Private Sub LoadCashData(sender As Object, e As EventArgs) Handles itemEdit.Click
-        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(grdCash))) = ResourceReader.ReadInt32(15572) Then
         Else
             Try
                 _lastRecordCount = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(grvGrupoProduct, FocusedRowHandleReader.Invoke(grvGrupoProduct), CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(27322)))))
@@ -111,7 +111,7 @@ Partial Public Class frmCashMain
                 ' The view is checked again after IsExported is set, and this second check can
                 ' still stop the detail form from opening.
                 DatabaseModule.IsExported = ResourceReader.ReadInt32(15584) <> 0
-                If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCash))) = ResourceReader.ReadInt32(15588) Then
+                If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(grdCash))) = ResourceReader.ReadInt32(15588) Then
                     Return
                 End If
                 ' These values apply only while ShowCashDetail runs; both flags are assigned again
@@ -144,11 +144,11 @@ Partial Public Class frmCashMain
                     If If(BoolConverter.Invoke(chkGroup), 1, 0) = ResourceReader.ReadInt32(15640) Then
                         GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15644) <> 0, ResourceReader.ReadInt32(15648)))
                         ConfigureGridColumns()
-                        ControlLayoutRefresher.Invoke(Me)
+                        LayoutPerformer.Invoke(Me)
                     Else
                         GridBinder.Invoke(grdCash, LoadCashTable(ResourceReader.ReadInt32(15652) <> 0, ResourceReader.ReadInt32(15656)))
                         ConfigureCashGrid()
-                        BoundWindowRefresher.Invoke(Me)
+                        FormRefresher.Invoke(Me)
                     End If
                 Catch ex As Exception
                     MessageBoxShower.Invoke(DayHolder.InvokeStatic(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), ResourceReader.ReadInt32(15660), ResourceReader.ReadInt32(15664))
@@ -170,7 +170,7 @@ Partial Public Class frmCashMain
         ' This always loads the cash items path, whatever the state of chkGroup.
         GridBinder.Invoke(grdCash, LoadCashItems(ResourceReader.ReadInt32(15676) <> 0, ResourceReader.ReadInt32(15680)))
         ConfigureGridColumns()
-        ControlLayoutRefresher.Invoke(Me)
+        LayoutPerformer.Invoke(Me)
         ReceiptPrinter2.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(grvGrupoProduct), StringTable2.GetString(17178)), ResourceReader.ReadInt32(15684) <> 0)
     End Sub
 End Class

@@ -11,7 +11,7 @@ Partial Public Class frmCashToInvoice
         Dim answer As Byte
         ' The same view check runs again after confirmation; when it matches, nothing in this
         ' method runs.
-        Dim condition As Boolean = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18388)
+        Dim condition As Boolean = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.MainViewGetter.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18388)
         If condition Then
         Else
             ' Read from the row and column picked by index 18392 and converted to Long, so a
@@ -31,7 +31,7 @@ Partial Public Class frmCashToInvoice
             If condition Then
                 ' Checked again after the prompt, so the module flags are left unchanged if the
                 ' view state changed while the dialog was open.
-                If Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18424) Then
+                If Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.MainViewGetter.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18424) Then
                     Exit Sub
                 End If
                 ' All three module flags are set before the detail screen opens, so that screen
@@ -49,7 +49,7 @@ Partial Public Class frmCashToInvoice
         ' form stays open.
         If CType(Support.OpenFormsGetter.Invoke(), IEnumerable).OfType(Of frmInvoiceDetail)().Any() Then
             Dim detailForm As frmInvoiceDetail = Support.ReportContext.ActiveDocument.InvoiceDetail
-            Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(38666), "", CType(Support.ConstantTable.ReadInt32(18440), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18444), MessageBoxIcon))
+            Support.MessageBoxShower.Invoke(Support.StringTable2.GetString(38666), "", CType(Support.ConstantTable.ReadInt32(18440), MessageBoxButtons), CType(Support.ConstantTable.ReadInt32(18444), MessageBoxIcon))
             Support.KeyPreviewSetter.Invoke(detailForm, Support.ConstantTable.ReadInt32(18448) <> 0)
             detailForm = Support.InvoiceDetailFormHolder.EmptyInvoice
         Else
@@ -77,7 +77,7 @@ Partial Public Class frmCashToInvoice
     Private Sub ConvertCashToInvoiceFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddByCash.Click
         ' Same view check as the conversion itself, so a menu click on an empty state does
         ' nothing.
-        If Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
+        If Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.MainViewGetter.Invoke(Splits))) = Support.ConstantTable.ReadInt32(18468) Then
         Else
             ConvertCashToInvoice(Support.ObjectValueGetter.Call(sender), e)
         End If

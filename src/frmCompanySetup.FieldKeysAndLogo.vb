@@ -138,7 +138,7 @@ Partial Public Class frmCompanySetup
             ' The type check reads the dialog path again; here it holds the same value as
             ' _imagePath.
             If If(Support.StringDateHelpers.IsValidImageFile(Support.FileDialogFileNameReader.Invoke(dialog)), 1, 0) = Support.ResourceReader.ReadInt32(31836) Then
-                Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(63042), Support.StringTable2.GetString(3688),
+                Support.MessageBoxShower.Invoke(Support.StringTable2.GetString(63042), Support.StringTable2.GetString(3688),
                                                                               CType(Support.ResourceReader.ReadInt32(31840), MessageBoxButtons),
                                                                               CType(Support.ResourceReader.ReadInt32(31844), MessageBoxIcon))
                 _imagePath = _previousImagePath
@@ -150,7 +150,7 @@ Partial Public Class frmCompanySetup
             ' The limit test and the figure shown in the message divide the file size by
             ' separately stored constants. Changing one does not change the other.
             If Support.FileSizeReader.Invoke(fileInfo) / Support.ResourceReader.ReadDouble(31848) > Support.ResourceReader.ReadDouble(31856) Then
-                Support.MessageBoxPrompter.Invoke(Support.InstanceHolder095.Run(Support.StringTable2.GetString(63159),
+                Support.MessageBoxShower.Invoke(Support.InstanceHolder095.Run(Support.StringTable2.GetString(63159),
                                                                            Support.SlotHolder026.Run(Support.FileSizeReader.Invoke(fileInfo) / Support.ResourceReader.ReadDouble(31864), Support.StringTable2.GetString(63210)),
                                                                            Support.StringTable2.GetString(63221)),
                                                                            Support.StringTable2.GetString(3923),
@@ -171,7 +171,7 @@ Partial Public Class frmCompanySetup
                 messageParts(Support.ResourceReader.ReadInt32(31900)) = Support.StringTable2.GetString(63353)
                 messageParts(Support.ResourceReader.ReadInt32(31904)) = Support.SlotHolder026.Run(Support.ImageHeightReader.Invoke(logoImage), Support.StringTable2.GetString(63210))
                 messageParts(Support.ResourceReader.ReadInt32(31908)) = Support.StringTable2.GetString(63392)
-                Support.MessageBoxPrompter.Invoke(Support.SharedHolder031.Run(messageParts), Support.StringTable2.GetString(3923),
+                Support.MessageBoxShower.Invoke(Support.SharedHolder031.Run(messageParts), Support.StringTable2.GetString(3923),
                                                                                 CType(Support.ResourceReader.ReadInt32(31912), MessageBoxButtons),
                                                                                 CType(Support.ResourceReader.ReadInt32(31916), MessageBoxIcon))
                 logoImage.Dispose()

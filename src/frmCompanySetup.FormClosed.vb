@@ -7,7 +7,7 @@ Partial Public Class frmCompanySetup
     ''' </summary>
     Private Sub HandleCompanySetupClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Support.ObjectDisposer.Invoke(Me)
-        Support.FormRedrawer.Invoke(Me)
+        Support.FormRefresher.Invoke(Me)
     End Sub
 
 End Class

@@ -136,16 +136,16 @@ Partial Public Class frmCustomer
         ' Every font here uses the family from StringTable2 entry 538. Size and style are read
         ' separately for each appearance, so one appearance can change without affecting the
         ' others.
-        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37440), CType(ResourceReader.ReadInt32(37444), FontStyle)))
+        AppearanceFontSetter.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37440), CType(ResourceReader.ReadInt32(37444), FontStyle)))
         IndicatorWidthSetter.Invoke(targetView, ResourceReader.ReadInt32(37448))
         GridViewRowHeightSetter.Invoke(targetView, ResourceReader.ReadInt32(37452))
-        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37456), CType(ResourceReader.ReadInt32(37460), FontStyle)))
-        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37464), CType(ResourceReader.ReadInt32(37468), FontStyle)))
+        AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37456), CType(ResourceReader.ReadInt32(37460), FontStyle)))
+        AppearanceFontSetter.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37464), CType(ResourceReader.ReadInt32(37468), FontStyle)))
         ' Unlike the three fonts above, this one and the next two get only a size and keep the
         ' default style.
-        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37472)))
-        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37476)))
-        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37480)))
+        AppearanceFontSetter.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37472)))
+        AppearanceFontSetter.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37476)))
+        AppearanceFontSetter.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(targetView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(37480)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(targetView), ResourceReader.ReadInt32(37484) <> 0)
         ' WordWrap, DefaultBoolean, DrawFocusRectStyle and GroupFooterShowMode are all cast from
         ' stored integers without range checks, so those stored values must be valid members.

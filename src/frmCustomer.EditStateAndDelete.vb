@@ -96,7 +96,7 @@ Partial Public Class frmCustomer
         Dim ex As Exception
 
         ' Nothing happens unless the grid check passes.
-        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomer))) = ConstantTable.GetValue(38992) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(grdCustomer))) = ConstantTable.GetValue(38992) Then
         Else
             ' Rows whose value in this column equals the configured value are never deleted.
             If ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(gvCustomer, SelectedRowHandlesReader.Invoke(gvCustomer)(ConstantTable.GetValue(38996)), StringTable2.GetString(14184))) = ConstantTable.GetValue(39000) Then
@@ -111,19 +111,19 @@ Partial Public Class frmCustomer
             Try
                 ' A count above the threshold means other records still refer to this customer.
                 ' The message names it and nothing is deleted.
-                If RecordCountReader.Invoke(_dataBase, cmd) > ConstantTable.GetValue(39012) Then
-                    MessageBoxPrompter.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), sCoName, StringTable2.GetString(73889)), StringTable2.GetString(3923), CType(ConstantTable.GetValue(39016), MessageBoxButtons), CType(ConstantTable.GetValue(39020), MessageBoxIcon))
+                If QueryRecordCounter.Invoke(_dataBase, cmd) > ConstantTable.GetValue(39012) Then
+                    MessageBoxShower.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), sCoName, StringTable2.GetString(73889)), StringTable2.GetString(3923), CType(ConstantTable.GetValue(39016), MessageBoxButtons), CType(ConstantTable.GetValue(39020), MessageBoxIcon))
                     Exit Sub
                 End If
                 ' The second usage check runs only if the first one found nothing. Each check has
                 ' its own message.
                 cmd = InstanceHolder095.Execute(StringTable2.GetString(73988), SlotHolder009.Execute(lngCoId), StringTable2.GetString(73809))
-                If RecordCountReader.Invoke(_dataBase, cmd) > ConstantTable.GetValue(39024) Then
-                    MessageBoxPrompter.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), sCoName, StringTable2.GetString(74404)), StringTable2.GetString(3923), CType(ConstantTable.GetValue(39028), MessageBoxButtons), CType(ConstantTable.GetValue(39032), MessageBoxIcon))
+                If QueryRecordCounter.Invoke(_dataBase, cmd) > ConstantTable.GetValue(39024) Then
+                    MessageBoxShower.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), sCoName, StringTable2.GetString(74404)), StringTable2.GetString(3923), CType(ConstantTable.GetValue(39028), MessageBoxButtons), CType(ConstantTable.GetValue(39032), MessageBoxIcon))
                     Exit Sub
                 End If
             Catch ex
-                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ConstantTable.GetValue(39036), MessageBoxButtons), CType(ConstantTable.GetValue(39040), MessageBoxIcon))
+                MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ConstantTable.GetValue(39036), MessageBoxButtons), CType(ConstantTable.GetValue(39040), MessageBoxIcon))
                 Exit Sub
             End Try
 
@@ -147,7 +147,7 @@ Partial Public Class frmCustomer
     End Sub
 
     Private Sub StartEditing(sender As Object, e As EventArgs) Handles cmdDelete.Click
-        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomer))) = ConstantTable.GetValue(39072) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(grdCustomer))) = ConstantTable.GetValue(39072) Then
         Else
             Holder043.Invoke(grdCustomer)
             ' The handler runs before the controls switch to the editing state.

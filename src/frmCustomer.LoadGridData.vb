@@ -70,8 +70,8 @@ Partial Public Class frmCustomer
             Dim countLabel As Label = lblCount
             Dim prefix As String = StringTable2.GetString(29531)
             count = DataRowCountReader.Apply(CommentHolder.Run(dt))
-            ControlTextWriter.Invoke(countLabel, InstanceHolder095.Invoke(prefix, ValueFormatter.Invoke(count, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
-            ResourceDisposer.Invoke(dt)
+            ControlTextSetter.Invoke(countLabel, InstanceHolder095.Invoke(prefix, ValueFormatter.Invoke(count, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
+            ObjectDisposer.Invoke(dt)
             gridView = gvElgants
             ' This runs after GridBinder so the columns looked up by index and by name come from
             ' dt.

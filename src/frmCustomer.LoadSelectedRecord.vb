@@ -12,7 +12,7 @@ Partial Public Class frmCustomer
         Dim iRowHandle As Integer
         Dim dtCustomer As DataTable
 
-        Dim bCheck As Boolean = ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomers))) = ResourceReader.ReadInt32(37020)
+        Dim bCheck As Boolean = ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(grdCustomers))) = ResourceReader.ReadInt32(37020)
         If Not bCheck Then
             lSelectedId = ValueToLongConverter.Invoke(GridViewCellValueReader.Invoke(gvCustomers, SelectedRowHandlesReader.Invoke(gvCustomers)(ResourceReader.ReadInt32(37024)), StringTable2.GetString(14184)))
             ' Stops with no message when either test holds, so the notice and the loading
@@ -25,7 +25,7 @@ Partial Public Class frmCustomer
             ' One stored id shows a notice in place of loading a record.
             bCheck = (lSelectedId = ResourceReader.ReadInt32(37036))
             If bCheck Then
-                MessageBoxPrompter.Invoke(StringTable2.GetString(67212), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(37040), MessageBoxButtons), CType(ResourceReader.ReadInt32(37044), MessageBoxIcon))
+                MessageBoxShower.Invoke(StringTable2.GetString(67212), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(37040), MessageBoxButtons), CType(ResourceReader.ReadInt32(37044), MessageBoxIcon))
             Else
                 ' When chkNewEntry is checked, only txtId is touched and no record is read.
                 bCheck = CheckBoxCheckedReader.Invoke(chkNewEntry)
@@ -34,7 +34,7 @@ Partial Public Class frmCustomer
                 Else
                     ' The row handle is read again and tested on its own, so this branch stops
                     ' before any query runs if the grid has no usable row.
-                    iRowHandle = ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdCustomers)))
+                    iRowHandle = ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(grdCustomers)))
                     bCheck = (If(iRowHandle > ResourceReader.ReadInt32(37048), 1, 0) = ResourceReader.ReadInt32(37052))
                     If bCheck Then
                         Exit Sub
@@ -94,7 +94,7 @@ Partial Public Class frmCustomer
                     ' The cleanup calls come after every field has been read from dtCustomer;
                     ' moving them earlier would leave the reads below without their data.
                     dtCustomer = DataTableHolder.Value
-                    ResourceDisposer.Invoke(DatabaseModule.DataSet)
+                    ObjectDisposer.Invoke(DatabaseModule.DataSet)
                     ObjectDisposer.Invoke(DatabaseModule.Adapter)
                     ' _autoIdEnabled is reset only after a record has loaded in full.
                     _autoIdEnabled = ResourceReader.ReadInt32(37140) <> 0

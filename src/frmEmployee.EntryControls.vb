@@ -80,9 +80,9 @@ Partial Public Class frmEmployee
             ' Only in quiet mode are rows counted. Above the stored limit a message is shown and
             ' the method returns before any control, the auto-number box or either lookup list is
             ' touched.
-            flag = Support.RecordCountReader.Invoke(_dataBase, Support.DatabaseModule.SqlText) > Support.ResourceReader.ReadInt32(42620)
+            flag = Support.QueryRecordCounter.Invoke(_dataBase, Support.DatabaseModule.SqlText) > Support.ResourceReader.ReadInt32(42620)
             If flag Then
-                Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(79886), Support.StringTable2.GetString(9311), CType(Support.ResourceReader.ReadInt32(42624), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(42628), MessageBoxIcon))
+                Support.MessageBoxShower.Invoke(Support.StringTable2.GetString(79886), Support.StringTable2.GetString(9311), CType(Support.ResourceReader.ReadInt32(42624), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(42628), MessageBoxIcon))
                 Exit Sub
             End If
         End If

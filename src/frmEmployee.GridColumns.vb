@@ -93,16 +93,16 @@ Partial Public Class frmEmployee
         ' Every font in this method uses the family from StringTable2 entry 538, so that one entry
         ' sets the typeface of the whole list. Sizes come from ReadSingle and styles from
         ' ReadInt32.
-        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42044), CType(ResourceReader.ReadInt32(42048), FontStyle)))
+        AppearanceFontSetter.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42044), CType(ResourceReader.ReadInt32(42048), FontStyle)))
         IndicatorWidthSetter.Invoke(gridView, ResourceReader.ReadInt32(42052))
         GridViewRowHeightSetter.Invoke(gridView, ResourceReader.ReadInt32(42056))
-        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42060), CType(ResourceReader.ReadInt32(42064), FontStyle)))
-        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42068), CType(ResourceReader.ReadInt32(42072), FontStyle)))
+        AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42060), CType(ResourceReader.ReadInt32(42064), FontStyle)))
+        AppearanceFontSetter.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42068), CType(ResourceReader.ReadInt32(42072), FontStyle)))
         ' SharedHolder015 is given only a family and a size, with no style argument, unlike the
         ' FontFactory calls above.
-        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42076)))
-        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42080)))
-        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42084)))
+        AppearanceFontSetter.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42076)))
+        AppearanceFontSetter.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42080)))
+        AppearanceFontSetter.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(42084)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(gridView), ResourceReader.ReadInt32(42088) <> 0)
         WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gridView))), CType(ResourceReader.ReadInt32(42092), WordWrap))
         ' DefaultBoolean.Default leaves the choice to the inherited setting instead of forcing

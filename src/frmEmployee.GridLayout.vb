@@ -19,14 +19,14 @@ Partial Class frmEmployee
         target = SharedGridViewHolder.Grid
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Me.gvEmployee
         ' The stored integer is cast to FontStyle flags, so it can combine several styles.
-        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41876), CType(ResourceReader.ReadInt32(41880), FontStyle)))
+        AppearanceFontSetter.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41876), CType(ResourceReader.ReadInt32(41880), FontStyle)))
         IndicatorWidthSetter.Invoke(view, ResourceReader.ReadInt32(41884))
         GridViewRowHeightSetter.Invoke(view, ResourceReader.ReadInt32(41888))
-        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41892), CType(ResourceReader.ReadInt32(41896), FontStyle)))
-        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41900), CType(ResourceReader.ReadInt32(41904), FontStyle)))
-        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41908)))
-        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41912)))
-        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41916)))
+        AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41892), CType(ResourceReader.ReadInt32(41896), FontStyle)))
+        AppearanceFontSetter.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41900), CType(ResourceReader.ReadInt32(41904), FontStyle)))
+        AppearanceFontSetter.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41908)))
+        AppearanceFontSetter.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41912)))
+        AppearanceFontSetter.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(41916)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(view), ResourceReader.ReadInt32(41920) <> 0)
         ' CType does not check the integer against WordWrap, so an undefined number is set without
         ' any error.

@@ -69,7 +69,7 @@ Partial Public Class frmEmployee
         ' When the grid-view check matches the read value, nothing happens and the window stays
         ' open. Otherwise a value from the focused row is stored before closing, so code that
         ' reads DatabaseModule.UserName after the window shuts sees the chosen employee.
-        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(grdEmployee))) = ResourceReader.ReadInt32(42976) Then
         Else
             DatabaseModule.UserName = SharedHolder062.Execute(GridViewCellValueReader.Invoke(gvEmployee, SelectedRowHandlesReader.Invoke(gvEmployee)(ResourceReader.ReadInt32(42980)), StringTable2.GetString(77712)))
             FormCloser.Invoke(Me)

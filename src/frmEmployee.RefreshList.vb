@@ -8,23 +8,23 @@ Partial Public Class frmEmployee
     Private Sub HandleEmployeeLoad(sender As Object, e As EventArgs) Handles Me.Load
         WindowFontHolder.Invoke(CharSetFontFactory.Invoke(StringTable2.GetString(538), ResourceReader.ReadSingle(41588), CType(ResourceReader.ReadInt32(41592), FontStyle), CType(ResourceReader.ReadInt32(41596), GraphicsUnit), CByte(ResourceReader.ReadInt32(41600))))
         If AppFlags.WorkspaceMode Then
-            VisibleFlagSetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41604) <> 0)
+            ControlVisibilitySetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41604) <> 0)
             MaximizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41608) <> 0)
             ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41612) <> 0)
         Else
             DockSetter.Invoke(Me, CType(ResourceReader.ReadInt32(41616), DockStyle))
             FormBorderStyleSetter.Invoke(Me, CType(ResourceReader.ReadInt32(41620), FormBorderStyle))
-            VisibleFlagSetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41624) <> 0)
+            ControlVisibilitySetter.Invoke(Me.SearchPanel, ResourceReader.ReadInt32(41624) <> 0)
             ControlBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41628) <> 0)
             MaximizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41632) <> 0)
             MinimizeBoxSetter.Invoke(Me, ResourceReader.ReadInt32(41636) <> 0)
         End If
-        ControlTextWriter.Invoke(Me.lblActive, "")
+        ControlTextSetter.Invoke(Me.lblActive, "")
         Me.SetControlsEnabled(ResourceReader.ReadInt32(41640) <> 0)
         ControlBackColorSetter.Invoke(Me.pnlHeader, ControlFaceColorGetter.Invoke())
     End Sub
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ObjectDisposer.Invoke(Me) : FormRedrawer.Invoke(Me)
+        ObjectDisposer.Invoke(Me) : FormRefresher.Invoke(Me)
     End Sub
     Private Sub RefreshEmployeeList(Optional ByVal bysearch As Boolean = False, Optional ByVal FilterValue As Long = 0)
         DatabaseModule.SqlText = StringTable2.GetString(76141)
@@ -72,8 +72,8 @@ Partial Public Class frmEmployee
             Dim CountLabel As Label = Me.lblActive
             Dim CountPrefix As String = StringTable2.GetString(29531)
             RowCount = DataRowCountReader.Apply(CommentHolder.Apply(Dta))
-            ControlTextWriter.Invoke(CountLabel, InstanceHolder095.Invoke(CountPrefix, ValueFormatter.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
-            ResourceDisposer.Invoke(Dta)
+            ControlTextSetter.Invoke(CountLabel, InstanceHolder095.Invoke(CountPrefix, ValueFormatter.Invoke(RowCount, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
+            ObjectDisposer.Invoke(Dta)
             GridView1 = Me.EmployeeView
             ProtectedSelfHolder090.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41720)), StringTable2.GetString(11660))
             ReceiptPrinter2.Apply(Holder1032.Apply(UnitHolder.Apply(GridView1), ResourceReader.ReadInt32(41724)), ResourceReader.ReadInt32(41728) <> 0)

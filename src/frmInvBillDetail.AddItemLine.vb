@@ -42,7 +42,7 @@ Partial Public Class frmInvBillDetail
             Next
             If If(l_blnFound, 1, 0) = ResourceReader.ReadInt32(49760) Then
                 If AppFlags.IsQuietMode AndAlso If(RowCountReader.GetLimit(dgvBillDetail) < ResourceReader.ReadInt32(49764), 1, 0) = ResourceReader.ReadInt32(49768) Then
-                    MessageBoxPrompter.Invoke(StringTable2.GetString(92373), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(49772), MessageBoxButtons), CType(ResourceReader.ReadInt32(49776), MessageBoxIcon))
+                    MessageBoxShower.Invoke(StringTable2.GetString(92373), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(49772), MessageBoxButtons), CType(ResourceReader.ReadInt32(49776), MessageBoxIcon))
                     TextResetter.Invoke(txtItemCode)
                     Holder043.Invoke(txtItemCode)
                     SaveBillDetail = ResourceReader.ReadInt32(49780) <> 0

@@ -27,7 +27,7 @@ Partial Class frmInvBillDetail
     ''' </summary>
     Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Global.Support.ObjectDisposer.Invoke(Me)
-        Global.Support.FormRedrawer.Invoke(Me)
+        Global.Support.FormRefresher.Invoke(Me)
     End Sub
 
     Private Sub HandleKeyDown2(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

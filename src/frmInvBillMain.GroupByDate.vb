@@ -21,7 +21,7 @@ Partial Public Class frmInvBillMain
         If Not flag Then
             ' The grid is bound before any column is looked up by name below.
             GridBinder.Invoke(dgvinvdetmain, BuildInvoiceTable(CByte(ResourceReader.ReadInt32(53224))))
-            FormControlsRefresher.Invoke(Me)
+            FormRefresher.Invoke(Me)
 
             ' The early exit comes after binding, so the grid keeps its data even when no
             ' summaries are added.

@@ -48,9 +48,9 @@ Partial Public Class frmInvoiceData
             ' The inner If turns one comparison into 1 or 0, and that is compared with a
             ' second value, so exactly one of the two status texts is shown.
             If If(queryResult = ResourceReader.ReadInt32(56752), 1, 0) = ResourceReader.ReadInt32(56756) Then
-                ControlTextWriter.Invoke(lblStatus, InstanceHolder095.Execute(StringTable2.GetString(29531), SlotHolder026.Execute(queryResult, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
+                ControlTextSetter.Invoke(lblStatus, InstanceHolder095.Execute(StringTable2.GetString(29531), SlotHolder026.Execute(queryResult, StringTable2.GetString(35940)), StringTable2.GetString(35949)))
             Else
-                ControlTextWriter.Invoke(lblStatus, StringTable2.GetString(35966))
+                ControlTextSetter.Invoke(lblStatus, StringTable2.GetString(35966))
             End If
 
             view = gvInvoices
@@ -90,11 +90,11 @@ Partial Public Class frmInvoiceData
             view = gvInvoices
             IndicatorWidthSetter.Invoke(view, ResourceReader.ReadInt32(56896))
             GridViewRowHeightSetter.Invoke(view, ResourceReader.ReadInt32(56900))
-            Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56904), ResourceReader.ReadInt32(56908)))
-            Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56912), ResourceReader.ReadInt32(56916)))
-            Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56920)))
-            Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56924)))
-            Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56928)))
+            AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56904), ResourceReader.ReadInt32(56908)))
+            AppearanceFontSetter.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), FontFactory.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56912), ResourceReader.ReadInt32(56916)))
+            AppearanceFontSetter.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56920)))
+            AppearanceFontSetter.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56924)))
+            AppearanceFontSetter.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view)), SharedHolder015.Execute(StringTable2.GetString(538), ResourceReader.ReadSingle(56928)))
             RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(view), CBool(ResourceReader.ReadInt32(56932)))
             WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(view))), ResourceReader.ReadInt32(56936))
             VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(view), ResourceReader.ReadInt32(56940))
@@ -110,7 +110,7 @@ Partial Public Class frmInvoiceData
             ' Any failure inside the Try ends here, and the grid settings after the failing
             ' line are skipped. lblStatus keeps whatever it was last set to, which may be from
             ' an earlier load.
-            StyledMsgBoxShower.Execute(ExceptionMessage.Invoke(ex), ResourceReader.ReadInt32(56972), NothingHolder.Payload)
+            StyledMsgBoxShower.Execute(ExceptionMessageReader.Invoke(ex), ResourceReader.ReadInt32(56972), NothingHolder.Payload)
         End Try
     End Sub
 

@@ -16,8 +16,8 @@ Partial Public Class frmInvoiceData
             ' In quiet mode a value read with the stored SQL text is compared with a limit; above
             ' it a message is shown and the method returns before the load flags are set or the
             ' detail view opens.
-            If RecordCountReader.Invoke(_dataBase, DatabaseModule.SqlText) > ConstantTable.ReadInt32(56568) Then
-                MessageBoxPrompter.Invoke(StringTable2.GetString(73233), StringTable2.GetString(9311), CType(ConstantTable.ReadInt32(56572), MessageBoxButtons), CType(ConstantTable.ReadInt32(56576), MessageBoxIcon))
+            If QueryRecordCounter.Invoke(_dataBase, DatabaseModule.SqlText) > ConstantTable.ReadInt32(56568) Then
+                MessageBoxShower.Invoke(StringTable2.GetString(73233), StringTable2.GetString(9311), CType(ConstantTable.ReadInt32(56572), MessageBoxButtons), CType(ConstantTable.ReadInt32(56576), MessageBoxIcon))
                 Exit Sub
             End If
         End If
@@ -37,7 +37,7 @@ Partial Public Class frmInvoiceData
     End Sub
 
     Private Sub ForwardEvent(ByVal sender As Object, ByVal e As EventArgs) Handles grid.DoubleClick
-        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(grdInvoices))) = ConstantTable.ReadInt32(56596) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(grdInvoices))) = ConstantTable.ReadInt32(56596) Then
         Else
             OnDetailButtonClick(ObjectValueGetter.Call(sender), e)
         End If

@@ -171,7 +171,7 @@ Partial Class frmInvoiceDetail
             If c Then Support.SlotHolder075.Invoke(txtItemCode, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71540)))
             ' Runs after the default is applied, so a defaulted item code is also rewritten
             ' through these two calls before anything below reads it.
-            Support.SlotHolder075.Invoke(txtItemCode, Support.FlagTextConverter.Invoke(Support.ByteParser.Invoke(Support.Holder045.Invoke(txtItemCode))))
+            Support.SlotHolder075.Invoke(txtItemCode, Support.ByteToTextConverter.Invoke(Support.ByteParser.Invoke(Support.Holder045.Invoke(txtItemCode))))
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71544)
             ' Totals are recalculated only after the item code text has been defaulted and
             ' rewritten, and only when the auto-calculate state matches the table value.
@@ -202,7 +202,7 @@ Partial Class frmInvoiceDetail
             If c Then Support.SlotHolder075.Invoke(_quantityTextBox, Support.SelfHolder007.Run(Support.ConstantTable.ReadInt32(71576)))
             ' As with the item code, the rewrite follows the default, so an empty quantity that
             ' was defaulted is rewritten too before RecalculateTotals runs.
-            Support.SlotHolder075.Invoke(_quantityTextBox, Support.FlagTextConverter.Invoke(Support.ByteParser.Invoke(Support.Holder045.Invoke(_quantityTextBox))))
+            Support.SlotHolder075.Invoke(_quantityTextBox, Support.ByteToTextConverter.Invoke(Support.ByteParser.Invoke(Support.Holder045.Invoke(_quantityTextBox))))
             c = If(Support.BoolConverter.Invoke(chkAutoCalculate), 1, 0) = Support.ConstantTable.ReadInt32(71580)
             If c Then RecalculateTotals()
             Support.SlotHolder130.Run(Support.StringTable2.GetString(11733))

@@ -43,14 +43,14 @@ Partial Public Class frmInvoiceDetail
             ' the code appears twice only one line is changed.
             For intRow = ResourceReader.ReadInt32(67788) To RowCountReader.GetLimit(_dataGridView) - ResourceReader.ReadInt32(67792) Step ResourceReader.ReadInt32(67856)
                 If ValuesEqualChecker.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67796))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67800) <> 0) Then
-                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67804)), SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67808)))) + ResourceReader.ReadDouble(67812), StringTable2.GetString(10638)))
-                    dblAmount = ObjectToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67820))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67824)))))
+                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67804)), SlotHolder026.Execute(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67808)))) + ResourceReader.ReadDouble(67812), StringTable2.GetString(10638)))
+                    dblAmount = ValueToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67820))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67824)))))
                     ' The discount is either kept from a cell as it stands or worked out from the
                     ' new amount and a rate cell, then taken off the amount.
                     If CheckedStateReader.Invoke(chkDiscountAmount) Then
                         CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67828)), ValueSubtractor.Invoke(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67832)))))
                     Else
-                        dblDiscount = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67836)))), ResourceReader.ReadInt32(67840)))
+                        dblDiscount = ValueToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(dblAmount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67836)))), ResourceReader.ReadInt32(67840)))
                         CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(_dataGridView), intRow)), ResourceReader.ReadInt32(67844)), dblAmount - dblDiscount)
                     End If
                     ' Totals are refreshed right after the matched line changes, before the loop
@@ -68,7 +68,7 @@ Partial Public Class frmInvoiceDetail
                 ' leaves them undone.
                 If AppFlags.IsQuietMode Then
                     If If(RowCountReader.GetLimit(_dataGridView) < ResourceReader.ReadInt32(67864), 1, 0) = ResourceReader.ReadInt32(67868) Then
-                        MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(67872), ResourceReader.ReadInt32(67876))
+                        MessageBoxShower.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(67872), ResourceReader.ReadInt32(67876))
                         ReaderCloser.Invoke(DatabaseModule.Reader)
                         ObjectDisposer.Invoke(cmdSelect)
                         TextResetter.Invoke(txtBarcode)

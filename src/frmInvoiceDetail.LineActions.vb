@@ -31,7 +31,7 @@ Partial Public Class frmInvoiceDetail
         If SlotHolder106.Invoke(value, StringTable2.GetString(109562), ResourceReader.ReadInt32(68672) <> 0) = ResourceReader.ReadInt32(68676) Then
             If AppFlags.IsQuietMode Then
                 If If(RowCountReader.GetLimit(_dataGridView) < ResourceReader.ReadInt32(68680), 1, 0) = ResourceReader.ReadInt32(68684) Then
-                    MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(68688), ResourceReader.ReadInt32(68692))
+                    MessageBoxShower.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), ResourceReader.ReadInt32(68688), ResourceReader.ReadInt32(68692))
                     Exit Sub
                 End If
             End If

@@ -7,7 +7,7 @@ Partial Public Class frmInvoiceDetail
 
     Private Sub InvoiceDetailFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ObjectDisposer.Invoke(Me)
-        FormRedrawer.Invoke(Me)
+        FormRefresher.Invoke(Me)
     End Sub
     Private Sub InvoiceDetailKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Any open frmProduct instance counts, whatever opened it.

@@ -26,12 +26,12 @@ Partial Public Class frmInvoiceDetail
             For rowIndex As Integer = ResourceReader.ReadInt32(67968) To RowCountReader.GetLimit(Me._dataGridView) - ResourceReader.ReadInt32(67972) Step ResourceReader.ReadInt32(68036)
 
                 If ValuesEqualChecker.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67976))), SelfHolder134.Invoke(Holder08.Invoke(DatabaseModule.Reader, StringTable2.GetString(8966))), ResourceReader.ReadInt32(67980) <> 0) Then
-                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67984)), SlotHolder026.Execute(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67988)))) + ResourceReader.ReadDouble(67992), StringTable2.GetString(10638)))
-                    Dim amount As Double = ObjectToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68000))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68004)))))
+                    CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67984)), SlotHolder026.Execute(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(67988)))) + ResourceReader.ReadDouble(67992), StringTable2.GetString(10638)))
+                    Dim amount As Double = ValueToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68000))), CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68004)))))
                     If CheckedStateReader.Invoke(Me.FCP) Then
                         CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68008)), ValueSubtractor.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68012)))))
                     Else
-                        Dim deduction As Double = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68016)))), ResourceReader.ReadInt32(68020)))
+                        Dim deduction As Double = ValueToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68016)))), ResourceReader.ReadInt32(68020)))
                         CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(Me._dataGridView), rowIndex)), ResourceReader.ReadInt32(68024)), amount - deduction)
                     End If
                     RecalculateTotals()
@@ -44,7 +44,7 @@ Partial Public Class frmInvoiceDetail
             If If(itemFound, 1, 0) = ResourceReader.ReadInt32(68040) Then
 
                 If AppFlags.IsQuietMode AndAlso If(RowCountReader.GetLimit(Me._dataGridView) < ResourceReader.ReadInt32(68044), 1, 0) = ResourceReader.ReadInt32(68048) Then
-                    MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(68052), MessageBoxButtons), CType(ResourceReader.ReadInt32(68056), MessageBoxIcon))
+                    MessageBoxShower.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(68052), MessageBoxButtons), CType(ResourceReader.ReadInt32(68056), MessageBoxIcon))
                     ReaderCloser.Invoke(DatabaseModule.Reader)
                     ObjectDisposer.Invoke(command)
                     TextResetter.Invoke(Me.txtItemCode)

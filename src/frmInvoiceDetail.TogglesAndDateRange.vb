@@ -34,9 +34,9 @@ Partial Public Class frmInvoiceDetail
     End Sub
 
     Private Sub OnToDateChanged(sender As Object, e As EventArgs) Handles dtpToDate.ValueChanged
-        ' Fills the same label as OnFromDateChanged, but reads each date through TextPropertyReader
+        ' Fills the same label as OnFromDateChanged, but reads each date through ControlTextGetter
         ' and ValueToDateConverter first.
-        SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(ValueToDateConverter.Invoke(TextPropertyReader.Invoke(dtpFromDate)), ValueToDateConverter.Invoke(TextPropertyReader.Invoke(dtpToDate))))
+        SlotHolder075.Invoke(lblDayDifference, StringDateHelpers.FormatDayDifference(ValueToDateConverter.Invoke(ControlTextGetter.Invoke(dtpFromDate)), ValueToDateConverter.Invoke(ControlTextGetter.Invoke(dtpToDate))))
     End Sub
 
     Private Sub ToggleConfirmColumn(sender As Object, e As EventArgs) Handles chkConfirm.Click

@@ -223,13 +223,13 @@ Partial Public Class frmInvoiceMain
         SaveAndOpenExportedFile(sender, e)
     End Sub
 
-    ''' <summary>Closing the list disposes it and refreshes it, as ObjectDisposer and FormRedrawer do.</summary>
+    ''' <summary>Closing the list disposes it and refreshes it, as ObjectDisposer and FormRefresher do.</summary>
     Private Sub CheckUpdate_Bill(ByVal window As Form)
         ObjectDisposer.Invoke(window)
     End Sub
 
     Private Sub unSelectToolMain(ByVal window As Form)
-        FormRedrawer.Invoke(window)
+        FormRefresher.Invoke(window)
     End Sub
 
     ''' <summary>Shows the message window and returns the user's answer.</summary>

@@ -97,7 +97,7 @@ Partial Public Class frmInvoiceMain
             Catch ex As Exception
                 ' Any failure in the dialog, export or open is shown in a message box and does not
                 ' propagate.
-                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+                MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
             EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77924) <> 0)
@@ -144,7 +144,7 @@ Partial Public Class frmInvoiceMain
             End If
 
             Catch ex As Exception
-                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
+                MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(77916), MessageBoxButtons), CType(ResourceReader.ReadInt32(77920), MessageBoxIcon))
             End Try
 
             EnabledStateSetter.Invoke(pnlProgress, ResourceReader.ReadInt32(77948) <> 0)

@@ -65,7 +65,7 @@ Partial Public Class frmInvoiceMain
         FormBorderStyleSetter.Invoke(Me, CType(ConstantTable.ReadInt32(74996), System.Windows.Forms.FormBorderStyle))
         WindowCaptionSetter.Attach(Me, StringTable2.GetString(27277))
         DatabaseModule.IsUpdating = ConstantTable.ReadInt32(75000) <> 0
-        ControlTextWriter.Invoke(SearchDateControl, "")
+        ControlTextSetter.Invoke(SearchDateControl, "")
         ControlLeftSetter.Invoke(ChkSearchProduct, ControlLeftReader.Invoke(SearchDateControl) + ControlWidthReader.Invoke(SearchDateControl) + ConstantTable.ReadInt32(75004))
         Holder043.Attach(FirstInputControl)
         Call InitializeInvoiceGrid()

@@ -118,18 +118,18 @@ Partial Public Class frmInvoiceMain
         AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gvInvoice)), DefaultFontFactory.Create())
         ' Every font here uses family string 538, so that one entry changes the whole grid's
         ' typeface. Size and style come from separate readings.
-        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78732), CType(ResourceReader.ReadInt32(78736), FontStyle)))
+        AppearanceFontSetter.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78732), CType(ResourceReader.ReadInt32(78736), FontStyle)))
         ' This call and the next take the stored integer as it is, with no Boolean or enum
         ' conversion.
         IndicatorWidthSetter.Invoke(gvInvoice, ResourceReader.ReadInt32(78740))
         GridViewRowHeightSetter.Invoke(gvInvoice, ResourceReader.ReadInt32(78744))
-        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gvInvoice)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78748), CType(ResourceReader.ReadInt32(78752), FontStyle)))
-        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78756), CType(ResourceReader.ReadInt32(78760), FontStyle)))
+        AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(gvInvoice)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78748), CType(ResourceReader.ReadInt32(78752), FontStyle)))
+        AppearanceFontSetter.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78756), CType(ResourceReader.ReadInt32(78760), FontStyle)))
         ' These three fonts are built from family and size only. Unlike the FontFactory calls,
         ' they read no FontStyle value.
-        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78764)))
-        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78768)))
-        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78772)))
+        AppearanceFontSetter.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78764)))
+        AppearanceFontSetter.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78768)))
+        AppearanceFontSetter.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(78772)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(gvInvoice), ResourceReader.ReadInt32(78776) <> 0)
         WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(gvInvoice))), CType(ResourceReader.ReadInt32(78780), WordWrap))
         VerticalLinesSetter.Invoke(ViewOptionsReader.Invoke(gvInvoice), CType(ResourceReader.ReadInt32(78784), DefaultBoolean))

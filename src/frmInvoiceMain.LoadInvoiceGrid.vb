@@ -45,9 +45,9 @@ Partial Public Class frmInvoiceMain
             If ConnectionStateReader.Invoke(DatabaseModule.Connection) = ResourceReader.ReadInt32(75156) Then ConnectionOpener.Invoke(DatabaseModule.Connection)
             lngRecordCount = GridDataSetBinder.Invoke(_dataBase, DatabaseModule.SqlText, StringTable2.GetString(35925), txtDetail)
             If If(lngRecordCount = ResourceReader.ReadInt32(75160), 1, 0) = ResourceReader.ReadInt32(75164) Then
-                ControlTextWriter.Invoke(lblRecordCount, StringTable2.GetString(29531) & SlotHolder026.Execute(lngRecordCount, StringTable2.GetString(35940)) & StringTable2.GetString(35949))
+                ControlTextSetter.Invoke(lblRecordCount, StringTable2.GetString(29531) & SlotHolder026.Execute(lngRecordCount, StringTable2.GetString(35940)) & StringTable2.GetString(35949))
             Else
-                ControlTextWriter.Invoke(lblRecordCount, StringTable2.GetString(35966))
+                ControlTextSetter.Invoke(lblRecordCount, StringTable2.GetString(35966))
             End If
             ControlLeftSetter.Invoke(lblInfo, ControlLeftReader.Invoke(lblRecordCount) + ControlWidthReader.Invoke(lblRecordCount) + ResourceReader.ReadInt32(75168))
             objMainView = txtDetail_DetailGrid
@@ -97,7 +97,7 @@ Partial Public Class frmInvoiceMain
             objChildView = SharedGridViewHolder.Grid
             objMainView = SharedGridViewHolder.Grid
         Catch objErr As Exception
-            MsgBox(ExceptionMessage.Invoke(objErr), CType(ResourceReader.ReadInt32(75368), MsgBoxStyle), NothingHolder.Payload)
+            MsgBox(ExceptionMessageReader.Invoke(objErr), CType(ResourceReader.ReadInt32(75368), MsgBoxStyle), NothingHolder.Payload)
         End Try
         SlotHolder075.Invoke(txtSearch, "")
         Holder043.Invoke(txtSearch)

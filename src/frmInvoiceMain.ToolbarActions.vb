@@ -155,9 +155,9 @@ Partial Public Class frmInvoiceMain
             Support.DatabaseModule.SqlText = Support.StringTable2.GetString(31633)
             ' The count query runs only in quiet mode; a result above the stored limit shows a
             ' message and leaves before any flag changes or the detail window opens.
-            check = Support.RecordCountReader.Invoke(_dataBase, Support.DatabaseModule.SqlText) > Support.ResourceReader.ReadInt32(76472)
+            check = Support.QueryRecordCounter.Invoke(_dataBase, Support.DatabaseModule.SqlText) > Support.ResourceReader.ReadInt32(76472)
             If check Then
-                Support.MessageBoxPrompter.Invoke(Support.StringTable2.GetString(73233), Support.StringTable2.GetString(9311), CType(Support.ResourceReader.ReadInt32(76476), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(76480), MessageBoxIcon))
+                Support.MessageBoxShower.Invoke(Support.StringTable2.GetString(73233), Support.StringTable2.GetString(9311), CType(Support.ResourceReader.ReadInt32(76476), MessageBoxButtons), CType(Support.ResourceReader.ReadInt32(76480), MessageBoxIcon))
                 Exit Sub
             End If
         End If
@@ -182,7 +182,7 @@ Partial Public Class frmInvoiceMain
             Else
                 Support.GridBinder.Invoke(GrdInvoices, BuildInvoiceTable(Support.ResourceReader.ReadInt32(76508) <> 0, Support.ResourceReader.ReadInt32(76512)))
                 ConfigureGridColumns()
-                Support.FormLayoutPerformer.Invoke(Me)
+                Support.LayoutPerformer.Invoke(Me)
             End If
         Catch ex As Exception
             ' Any failure in binding or setup ends in a message box whose text is built from a
@@ -197,7 +197,7 @@ Partial Public Class frmInvoiceMain
     ''' </summary>
     Private Sub LoadInvoiceData(sender As Object, e As EventArgs) Handles btnEdit.Click, dgv.DoubleClick
         ' When the grid test matches the stored value, nothing is read and no flag changes.
-        Dim skip As Boolean = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76524)
+        Dim skip As Boolean = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.MainViewGetter.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76524)
         If skip Then
         Else
             Try
@@ -213,7 +213,7 @@ Partial Public Class frmInvoiceMain
                 Support.DatabaseModule.IsExported = Support.ResourceReader.ReadInt32(76536) <> 0
                 ' The same grid test as at the start runs again after IsExported is written; if it
                 ' matches now, the handler exits with IsExported already changed.
-                skip = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.GridMainViewReader.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76540)
+                skip = Support.ViewRowCountReader.Invoke(Support.GridViewCaster.TryCastToGridView(Support.MainViewGetter.Invoke(GrdInvoices))) = Support.ResourceReader.ReadInt32(76540)
                 If skip Then
                     Exit Sub
                 End If

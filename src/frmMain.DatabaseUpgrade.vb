@@ -47,7 +47,7 @@ Partial Public Class frmMain
             ' The message text comes from the exception through ExceptionMessageReader. Buttons and
             ' icon are cast from stored integers; CType to an enum does not range-check, so an
             ' out-of-range value still casts without error.
-            MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), GetString(3688), CType(ReadInt32(82092), MessageBoxButtons), CType(ReadInt32(82096), MessageBoxIcon))
+            MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), GetString(3688), CType(ReadInt32(82092), MessageBoxButtons), CType(ReadInt32(82096), MessageBoxIcon))
             ' Mirrors the check before the query: ConnectionCloser is applied to the connection only
             ' when ConnectionStateReader's result matches this constant.
             If CInt(ConnectionStateReader.Invoke(DatabaseModule.Connection)) = ReadInt32(82100) Then
@@ -742,7 +742,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' The message text comes from ErrObjectGetter through ErrorDescriptionReader, whereas the first
             ' catch builds it from the caught exception.
-            MessageBoxPrompter.Invoke(ErrorDescriptionReader.Invoke(ErrObjectGetter.Execute()), GetString(3688), CType(ReadInt32(82620), MessageBoxButtons), CType(ReadInt32(82624), MessageBoxIcon))
+            MessageBoxShower.Invoke(ErrorDescriptionReader.Invoke(ErrObjectGetter.Execute()), GetString(3688), CType(ReadInt32(82620), MessageBoxButtons), CType(ReadInt32(82624), MessageBoxIcon))
             ' Both error paths end with ProjectErrorClearer.Execute.
             ProjectErrorClearer.Execute()
         End Try

@@ -65,14 +65,14 @@ Partial Public Class frmMain
         _themeIndex = CByte(ResourceReader.ReadInt32(83020))
         ApplyThemeSettings(_themeIndex, BlackColorGetter.Invoke(), BlackColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83024), eStyle))
         ' This variant and variant 5 also restyle the status bar, unlike the other five.
-        StatusBarBackColorSetter.Invoke(Me.statusBar, BlackColorGetter.Invoke())
+        ControlBackColorSetter.Invoke(Me.statusBar, BlackColorGetter.Invoke())
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
     Private Sub ApplyStyleVariant5(sender As Object, e As System.EventArgs) Handles itemMobile2014.Click
         _themeIndex = CByte(ResourceReader.ReadInt32(83028))
         ApplyThemeSettings(_themeIndex, WhiteColorGetter.Invoke(), WhiteColorGetter.Invoke(), CType(ResourceReader.ReadInt32(83032), eStyle))
-        StatusBarBackColorSetter.Invoke(Me.statusBar, BlackColorGetter.Invoke())
+        ControlBackColorSetter.Invoke(Me.statusBar, BlackColorGetter.Invoke())
         SettingsStore.WriteValue(StringTable2.GetString(148555), StringTable2.GetString(148589), CStr(_themeIndex))
     End Sub
 
@@ -94,8 +94,8 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ApplyThemeSettings(ByVal btChangeSkin As Byte, ByVal c1 As System.Drawing.Color, ByVal c2 As System.Drawing.Color, ByRef rStyle As eStyle)
         Me.StyleManager1.ManagerStyle = rStyle
-        RibbonBackColorSetter.Invoke(Me.RibbonControl1, c1)
-        BarManagerBackColorSetter.Invoke(Me.barManager, c2)
+        ControlBackColorSetter.Invoke(Me.RibbonControl1, c1)
+        ControlBackColorSetter.Invoke(Me.barManager, c2)
         Me.itemOffice2016.Checked = ResourceReader.ReadInt32(83052) <> 0
         Me.itemOffice2010Blue.Checked = ResourceReader.ReadInt32(83056) <> 0
         Me.itemOffice2007Blue.Checked = ResourceReader.ReadInt32(83060) <> 0

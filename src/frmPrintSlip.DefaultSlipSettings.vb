@@ -73,7 +73,7 @@ Partial Public Class frmPrintSlip
         End If
         ' These calls take the DataSet and the Adapter only after every setting has been read from
         ' them, so they must stay after both branches.
-        ResourceDisposer.Invoke(DatabaseModule.DataSet)
+        ObjectDisposer.Invoke(DatabaseModule.DataSet)
         ObjectDisposer.Invoke(DatabaseModule.Adapter)
     End Sub
 

@@ -166,7 +166,7 @@ Partial Public Class frmPrintSlip
         Finally
         ' These calls act on the shared dataset and adapter after the branch has finished or
         ' stopped reading. Any new read from the tables must go above them.
-        ResourceDisposer.Invoke(DatabaseModule.DataSet)
+        ObjectDisposer.Invoke(DatabaseModule.DataSet)
         ObjectDisposer.Invoke(DatabaseModule.Adapter)
         End Try
     End Sub

@@ -76,6 +76,6 @@ Partial Public Class frmProduct
     End Sub
     Private Sub OnProductFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Global.Support.ObjectDisposer.Invoke(Me)
-        Global.Support.FormRedrawer.Invoke(Me)
+        Global.Support.FormRefresher.Invoke(Me)
     End Sub
 End Class

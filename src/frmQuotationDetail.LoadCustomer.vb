@@ -195,7 +195,7 @@ Partial Public Class frmQuotationDetail
             ' rows, or earlier in the current row, keep their values.
             ProjectErrorSetter.Invoke(exp)
             MessageShower.Invoke(ExceptionMessageReader.Invoke(exp))
-            ErrorClearer.Invoke()
+            ProjectErrorClearer.Execute()
         Finally
             If oData IsNot Nothing Then
                 ReaderCloser.Invoke(oData)

@@ -26,7 +26,7 @@ Partial Public Class frmQuotationMain
             Else
                 GridBinder.Invoke(resultGrid, BuildQuotationTable(ConstantTable.ReadInt32(106576) <> 0, ConstantTable.ReadInt32(106580)))
                 ConfigureGridView()
-                WindowRefresher.Invoke(Me)
+                FormRefresher.Invoke(Me)
             End If
         Catch ex As Exception
             ' The exception text is joined to a fixed message and shown to the user. The handler
@@ -36,7 +36,7 @@ Partial Public Class frmQuotationMain
     End Sub
 
     Private Sub OnLoadQuotation(sender As Object, e As EventArgs) Handles QuotationGridView.DoubleClick
-        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(resultGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(resultGrid))) = ConstantTable.ReadInt32(106592) Then Exit Sub
         Try
             ' The value read from resultGridView is kept in _cachedTotal, and the checks that
             ' follow decide whether the detail opens.
@@ -48,7 +48,7 @@ Partial Public Class frmQuotationMain
             End If
             ' The view check from the top of the handler is made again after the value has been
             ' read.
-            If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(resultGrid))) = ConstantTable.ReadInt32(106604) Then
+            If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(resultGrid))) = ConstantTable.ReadInt32(106604) Then
                 Exit Sub
             End If
             ' If ShowQuotationDetail throws, the Catch sets these three flags to the values used
@@ -83,7 +83,7 @@ Partial Public Class frmQuotationMain
                 Else
                     GridBinder.Invoke(resultGrid, BuildQuotationTable(ConstantTable.ReadInt32(106676) <> 0, ConstantTable.ReadInt32(106680)))
                     ConfigureGridView()
-                    WindowRefresher.Invoke(Me)
+                    FormRefresher.Invoke(Me)
                 End If
             Catch ex As Exception
                 MessageBoxShower.Invoke(DayHolder.InvokeShared(StringTable2.GetString(31870), ExceptionMessageReader.Invoke(ex)), StringTable2.GetString(3688), CType(ConstantTable.ReadInt32(106684), MessageBoxButtons), CType(ConstantTable.ReadInt32(106688), MessageBoxIcon))

@@ -38,16 +38,16 @@ Partial Public Class frmReceivedDetail
                                        ResourceReader.ReadInt32(117240) <> 0)
                 If cond Then
                     CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117244)),
-                                                  SlotHolder026.Call(ObjectToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117248)))) + ResourceReader.ReadDouble(117252),
+                                                  SlotHolder026.Call(ValueToDoubleConverter.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117248)))) + ResourceReader.ReadDouble(117252),
                                                                      StringTable2.GetString(10638)))
-                    amount = ObjectToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117260))),
+                    amount = ValueToDoubleConverter.Invoke(ObjectMultiplier.Invoke(CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117260))),
                                                                       CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117264)))))
                     cond = CheckedStateReader.Invoke(chkMode)
                     If cond Then
                         CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117268)),
                                                       ValueSubtractor.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117272)))))
                     Else
-                        remaining = ObjectToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117276)))),
+                        remaining = ValueToDoubleConverter.Invoke(ObjectDivider.Invoke(ObjectMultiplier.Invoke(amount, CellValueReader.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117276)))),
                                                                             ResourceReader.ReadInt32(117280)))
                         CellValueSetter.Invoke(InstanceHolder104.Invoke(InstanceHolder134.Invoke(NoddyHolder.Invoke(Holder41.Invoke(dgvReceived), rowIndex)), ResourceReader.ReadInt32(117284)), amount - remaining)
                     End If
@@ -60,7 +60,7 @@ Partial Public Class frmReceivedDetail
             cond = (If(found, 1, 0) = ResourceReader.ReadInt32(117300))
             If cond Then
                 If AppFlags.IsQuietMode AndAlso (If(RowCountReader.GetLimit(dgvReceived) < ResourceReader.ReadInt32(117304), 1, 0) = ResourceReader.ReadInt32(117308)) Then
-                    MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(117312), MessageBoxButtons), CType(ResourceReader.ReadInt32(117316), MessageBoxIcon))
+                    MessageBoxShower.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(117312), MessageBoxButtons), CType(ResourceReader.ReadInt32(117316), MessageBoxIcon))
                     ReaderCloser.Invoke(DatabaseModule.Reader)
                     ObjectDisposer.Invoke(cmd)
                     TextResetter.Invoke(ctlProgress)

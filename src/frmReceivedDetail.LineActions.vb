@@ -12,7 +12,7 @@ Partial Public Class frmReceivedDetail
                 ' In quiet mode, reaching the grid limit shows a message and exits before any row
                 ' is added.
                 If If(RowCountReader.GetLimit(dgvReceive) < ResourceReader.ReadInt32(118060), 1, 0) = ResourceReader.ReadInt32(118064) Then
-                    Dim result As DialogResult = MessageBoxPrompter.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(118068), MessageBoxButtons), CType(ResourceReader.ReadInt32(118072), MessageBoxIcon))
+                    Dim result As DialogResult = MessageBoxShower.Invoke(StringTable2.GetString(124311), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(118068), MessageBoxButtons), CType(ResourceReader.ReadInt32(118072), MessageBoxIcon))
                     Exit Sub
                 End If
             End If

@@ -11,7 +11,7 @@ Partial Public Class frmReceivedDetail
         Dim isInvalid As Boolean = SlotHolder106.Execute(Holder045.Invoke(txtReceivedNo), "", ResourceReader.ReadInt32(120100) <> 0) = ResourceReader.ReadInt32(120104) Or NothingChecker.Execute(Holder045.Invoke(txtReceivedNo)) Or TextLengthReader.Invoke(Holder045.Invoke(txtReceivedNo)) = ResourceReader.ReadInt32(120108)
         If isInvalid Then
 
-            MessageBoxPrompter.Invoke(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
+            MessageBoxShower.Invoke(StringTable2.GetString(92668), StringTable2.GetString(3923), CType(ResourceReader.ReadInt32(120112), MessageBoxButtons), CType(ResourceReader.ReadInt32(120116), MessageBoxIcon))
 
             ControlTabSelector.Invoke(lblStatus, lblNotSaved)
         Else
@@ -20,7 +20,7 @@ Partial Public Class frmReceivedDetail
             isInvalid = RowCountReader.GetLimit(dgvReceivedItems) = ResourceReader.ReadInt32(120120)
             If isInvalid Then
 
-                MessageBoxPrompter.Invoke(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(120124), MessageBoxButtons), CType(ResourceReader.ReadInt32(120128), MessageBoxIcon))
+                MessageBoxShower.Invoke(StringTable2.GetString(20708), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(120124), MessageBoxButtons), CType(ResourceReader.ReadInt32(120128), MessageBoxIcon))
                 Holder043.Invoke(txtItemSearch)
 
             Else

@@ -97,7 +97,7 @@ Partial Public Class frmReceivedDetail
 
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Me.UnLockedBy()
-        Support.FormRedrawer.Invoke(Me)
+        Support.FormRefresher.Invoke(Me)
     End Sub
 
     ''' <summary>

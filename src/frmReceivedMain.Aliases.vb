@@ -192,7 +192,7 @@ Partial Public Class frmReceivedMain
     End Function
 
     Private Sub CloseOtherForm(ByVal window As Form)
-        FormRedrawer.Invoke(window)
+        FormRefresher.Invoke(window)
     End Sub
 
     Private Sub LoadInventoryData()

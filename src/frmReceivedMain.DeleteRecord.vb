@@ -14,7 +14,7 @@ Partial Public Class frmReceivedMain
         ' read.
         If ViewRowCountReader.Invoke(gvReceived) = ResourceReader.ReadInt32(123536) Then Exit Sub
         If AppFlags.IsQuietMode Then
-            MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), ResourceReader.ReadInt32(123540), ResourceReader.ReadInt32(123544)) : Exit Sub
+            MessageBoxShower.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), ResourceReader.ReadInt32(123540), ResourceReader.ReadInt32(123544)) : Exit Sub
         End If
         Try
             RecID = ValueToDoubleConverter.Invoke(SelfHolder134.Invoke(RowCellValueReader.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived), CypressHolder.Invoke(UnitHolder.Invoke(gvReceived), StringTable2.GetString(241398)))))
@@ -27,13 +27,13 @@ Partial Public Class frmReceivedMain
             Try
                 ' This query runs before the prompt. When its result exceeds the stored limit, the
                 ' user is shown a message naming VNo and nothing is changed.
-                If RecordCountReader.Invoke(_database, StrSQL) > ResourceReader.ReadInt32(123552) Then
-                    MessageBoxPrompter.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), VNo, StringTable2.GetString(136272)), StringTable2.GetString(3923), ResourceReader.ReadInt32(123556), ResourceReader.ReadInt32(123560))
+                If QueryRecordCounter.Invoke(_database, StrSQL) > ResourceReader.ReadInt32(123552) Then
+                    MessageBoxShower.Invoke(InstanceHolder095.Execute(StringTable2.GetString(73852), VNo, StringTable2.GetString(136272)), StringTable2.GetString(3923), ResourceReader.ReadInt32(123556), ResourceReader.ReadInt32(123560))
                     Exit Sub
                 End If
             Catch ex As Exception
                 ' A failing query also ends the method before the prompt.
-                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
+                MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
                 Exit Sub
             End Try
             rst = CByte(DefaultButtonMessageBoxShower.Invoke(DayHolder.Execute(StringTable2.GetString(249409), VNo), StringTable2.GetString(32208), ResourceReader.ReadInt32(123572), ResourceReader.ReadInt32(123576), ResourceReader.ReadInt32(123580)))
@@ -70,13 +70,13 @@ Partial Public Class frmReceivedMain
                     ModalDialogShower.Invoke(ReportContext.ActiveDocument.ReceiptForm)
                 End If
                 GridViewRowDeleter.Invoke(gvReceived, FocusedRowHandleReader.Invoke(gvReceived))
-                ControlTextWriter.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(ViewRowCountReader.Invoke(gvReceived)), StringTable2.GetString(29550)))
+                ControlTextSetter.Invoke(lblCount, InstanceHolder095.Execute(StringTable2.GetString(29531), SelfHolder007.Execute(ViewRowCountReader.Invoke(gvReceived)), StringTable2.GetString(29550)))
                 ' lblCountTail is placed from two measures of lblCount plus a fixed offset, so it
                 ' moves when the count text changes.
                 ControlLeftSetter.Invoke(lblCountTail, ControlLeftReader.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(123616))
             End If
         Catch ex As Exception
-            MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
+            MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), ResourceReader.ReadInt32(123564), ResourceReader.ReadInt32(123568))
         End Try
     End Sub
 
@@ -87,6 +87,6 @@ Partial Public Class frmReceivedMain
         ' Masking with &HFF keeps only the low 8 bits, so CByte cannot overflow.
         GridBinder.Invoke(gcReceived, LoadReceivedList(CByte(ResourceReader.ReadInt32(123624) And &HFF)))
         ConfigureGridColumns()
-        WindowLayoutRefresher.Invoke(Me)
+        LayoutPerformer.Invoke(Me)
     End Sub
 End Class

@@ -96,7 +96,7 @@ Partial Public Class frmReceivedMain
             Catch ex As Exception
                 ' Failures from the dialog, the export or the opening step all end up here and are
                 ' reported with the exception text.
-                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+                MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             ' This call is outside the Try, so it runs whether the export succeeded or threw.
             EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124432) <> 0)
@@ -134,7 +134,7 @@ Partial Public Class frmReceivedMain
                 End Using
             End If
             Catch ex As Exception
-                MessageBoxPrompter.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
+                MessageBoxShower.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(124424), MessageBoxButtons), CType(ResourceReader.ReadInt32(124428), MessageBoxIcon))
             End Try
             EnabledStateSetter.Invoke(Me.grpMain, ResourceReader.ReadInt32(124456) <> 0)
         End If
@@ -147,7 +147,7 @@ Partial Public Class frmReceivedMain
         If Not (If(DatabaseModule.IsInitialized, 1, 0) = ResourceReader.ReadInt32(124460)) Then
             GridBinder.Invoke(Me.gcDetails, BuildReceivedTable(CByte(ResourceReader.ReadInt32(124464)), AppFlags.CurrentMode))
             ConfigureGridColumns2()
-            WindowLayoutPerformer.Invoke(Me)
+            LayoutPerformer.Invoke(Me)
             GridRefresher.Invoke(Me.gvDetails)
             ListClearer.Invoke(GroupSummaryGetter.Invoke(Me.gvDetails))
             GroupIndexSetter.Invoke(CypressHolder.Invoke(UnitHolder.Invoke(Me.gvDetails), StringTable2.GetString(11681)), ResourceReader.ReadInt32(124468))

@@ -101,7 +101,7 @@ Partial Public Class frmReceivedMain
         ' freshly loaded rows.
         SlotHolder075.Invoke(txtSearch, "")
         Holder043.Invoke(txtSearch)
-        ControlTextWriter.Invoke(lblRowCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
+        ControlTextSetter.Invoke(lblRowCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
         ' picRowCount is placed from two values of lblRowCount plus a stored offset. It has to be
         ' set after the label text, so that it follows the label's new size.
         ControlLeftSetter.Invoke(picRowCount, ControlLeftReader.Invoke(lblRowCount) + ControlWidthReader.Invoke(lblRowCount) + ResourceReader.ReadInt32(124332))

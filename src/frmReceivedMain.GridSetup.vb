@@ -71,15 +71,15 @@ Partial Class frmReceivedMain
         ColumnMenuFlagSetter.Invoke(MenuOptionsReader.Invoke(grvSummary), ResourceReader.ReadInt32(122164) <> 0)
 
         ' Every font in this block uses the same family name; only the size and style vary.
-        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122168), CType(ResourceReader.ReadInt32(122172), FontStyle)))
+        AppearanceFontSetter.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122168), CType(ResourceReader.ReadInt32(122172), FontStyle)))
         IndicatorWidthSetter.Invoke(dataGrid, ResourceReader.ReadInt32(122176))
         GridViewRowHeightSetter.Invoke(dataGrid, ResourceReader.ReadInt32(122180))
-        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(dataGrid)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122184), CType(ResourceReader.ReadInt32(122188), FontStyle)))
-        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122192), CType(ResourceReader.ReadInt32(122196), FontStyle)))
+        AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(dataGrid)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122184), CType(ResourceReader.ReadInt32(122188), FontStyle)))
+        AppearanceFontSetter.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122192), CType(ResourceReader.ReadInt32(122196), FontStyle)))
         ' These three fonts take only a family and size, with no style.
-        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122200)))
-        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122204)))
-        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122208)))
+        AppearanceFontSetter.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122200)))
+        AppearanceFontSetter.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122204)))
+        AppearanceFontSetter.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(122208)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(dataGrid), ResourceReader.ReadInt32(122212) <> 0)
         WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(dataGrid))), CType(ResourceReader.ReadInt32(122216), DevExpress.Utils.WordWrap))
         ' The DefaultBoolean values read here can also mean Default, which leaves the grid's own

@@ -81,7 +81,7 @@ Partial Public Class frmReceivedMain
         End Try
         SlotHolder075.Invoke(txtSearch, "")
         Holder043.Invoke(txtSearch)
-        ControlTextWriter.Invoke(lblCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
+        ControlTextSetter.Invoke(lblCount, InstanceHolder095.Call(StringTable2.GetString(29531), SlotHolder009.Call(rowCount), StringTable2.GetString(29550)))
         ' Placed from two measurements of lblCount plus a fixed offset, so it must run after
         ' the count text is set on the line above.
         ControlLeftSetter.Invoke(lblBesideCount, ControlLeftReader.Invoke(lblCount) + ControlWidthReader.Invoke(lblCount) + ResourceReader.ReadInt32(124596))

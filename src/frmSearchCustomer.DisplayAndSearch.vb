@@ -181,7 +181,7 @@ Partial Public Class frmSearchCustomer
     Private Sub HandleGroupChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' When this test on the grid's main view holds, the handler does nothing and the form
         ' stays open.
-        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(GridMainViewReader.Invoke(GridControl1))) = ResourceReader.ReadInt32(129120) Then
+        If ViewRowCountReader.Invoke(GridViewCaster.TryCastToGridView(MainViewGetter.Invoke(GridControl1))) = ResourceReader.ReadInt32(129120) Then
         Else
             ' The chosen value is written to the shared DatabaseModule.UserName before the form
             ' closes. HandleCloseClick closes without writing it, so closing that way leaves the

@@ -35,7 +35,7 @@ Partial Public Class frmStartControl
             ObjectDisposer.Invoke(DatabaseModule.Command)
             ' The label is only replaced after every row has been read, so a failure part-way
             ' leaves the previous figure showing.
-            ControlTextWriter.Invoke(lblDailySales, InstanceHolder095.Run(StringTable2.GetString(264396), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+            ControlTextSetter.Invoke(lblDailySales, InstanceHolder095.Run(StringTable2.GetString(264396), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
@@ -46,7 +46,7 @@ Partial Public Class frmStartControl
             ' keeps whatever it showed before.
             isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134316), CompareMethod)) > ResourceReader.ReadInt32(134320)
             If isMatch Then
-                MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134324), MessageBoxButtons), CType(ResourceReader.ReadInt32(134328), MessageBoxIcon))
+                MessageBoxShower.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134324), MessageBoxButtons), CType(ResourceReader.ReadInt32(134328), MessageBoxIcon))
                 ProcessStarter.Execute(StringTable2.GetString(264757))
                 ' The closing flag is set before ApplicationExiter runs, so that call already sees the
                 ' new value.
@@ -80,7 +80,7 @@ Partial Public Class frmStartControl
             Loop
             ReaderCloser.Invoke(reader)
             ObjectDisposer.Invoke(DatabaseModule.Command)
-            ControlTextWriter.Invoke(lblWeeklySales, InstanceHolder095.Run(StringTable2.GetString(265352), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+            ControlTextSetter.Invoke(lblWeeklySales, InstanceHolder095.Run(StringTable2.GetString(265352), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
@@ -88,7 +88,7 @@ Partial Public Class frmStartControl
             End If
             isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134348), CompareMethod)) > ResourceReader.ReadInt32(134352)
             If isMatch Then
-                MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
+                MessageBoxShower.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134356), MessageBoxButtons), CType(ResourceReader.ReadInt32(134360), MessageBoxIcon))
                 ProcessStarter.Execute(StringTable2.GetString(264757))
                 AppFlags.IsClosing = ResourceReader.ReadInt32(134364) <> 0
                 ApplicationExiter.Run()
@@ -120,7 +120,7 @@ Partial Public Class frmStartControl
             Loop
             ReaderCloser.Invoke(reader)
             ObjectDisposer.Invoke(DatabaseModule.Command)
-            ControlTextWriter.Invoke(lblMonthlySales, InstanceHolder095.Run(StringTable2.GetString(265929), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
+            ControlTextSetter.Invoke(lblMonthlySales, InstanceHolder095.Run(StringTable2.GetString(265929), SlotHolder026.Run(total, StringTable2.GetString(9062)), StringTable2.GetString(264471)))
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                 ReaderCloser.Invoke(reader)
@@ -128,7 +128,7 @@ Partial Public Class frmStartControl
             End If
             isMatch = TextPositionFinder.Invoke(ExceptionMessageReader.Invoke(ex), StringTable2.GetString(264482), CType(ResourceReader.ReadInt32(134380), CompareMethod)) > ResourceReader.ReadInt32(134384)
             If isMatch Then
-                MessageBoxPrompter.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
+                MessageBoxShower.Invoke(StringTable2.GetString(264531), StringTable2.GetString(3688), CType(ResourceReader.ReadInt32(134388), MessageBoxButtons), CType(ResourceReader.ReadInt32(134392), MessageBoxIcon))
                 ProcessStarter.Execute(StringTable2.GetString(264757))
                 AppFlags.IsClosing = ResourceReader.ReadInt32(134396) <> 0
                 ApplicationExiter.Run()

@@ -37,7 +37,7 @@ Partial Class frmStartControl
 
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs)
         Support.ObjectDisposer.Invoke(Me)
-        Support.FormRedrawer.Invoke(Me)
+        Support.FormRefresher.Invoke(Me)
     End Sub
 
     Private Sub ApplyFormSettings(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -52,8 +52,8 @@ Partial Class frmStartControl
         ' passes through unchanged.
         Support.FormBorderStyleSetter.Invoke(Me, CType(Support.ResourceReader.ReadInt32(134300), FormBorderStyle))
         ' The sum labels start empty when the settings are applied.
-        Support.ControlTextWriter.Invoke(LblSumCash, "")
-        Support.ControlTextWriter.Invoke(LblSumInvoice, "")
-        Support.ControlTextWriter.Invoke(LblSumQuotation, "")
+        Support.ControlTextSetter.Invoke(LblSumCash, "")
+        Support.ControlTextSetter.Invoke(LblSumInvoice, "")
+        Support.ControlTextSetter.Invoke(LblSumQuotation, "")
     End Sub
 End Class

@@ -75,7 +75,7 @@ Partial Public Class frmStockMain
             ' In quiet mode only a message is shown and nothing is deleted.
             If AppFlags.IsQuietMode Then
 
-                MessageBoxPrompter.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(136536), MessageBoxButtons), CType(ResourceReader.ReadInt32(136540), MessageBoxIcon))
+                MessageBoxShower.Invoke(StringTable2.GetString(31967), StringTable2.GetString(9311), CType(ResourceReader.ReadInt32(136536), MessageBoxButtons), CType(ResourceReader.ReadInt32(136540), MessageBoxIcon))
 
             Else
                 ' If the focused row's id matches this value, the handler exits before touching
@@ -117,7 +117,7 @@ Partial Public Class frmStockMain
 
                     Call ConfigureGridColumns()
 
-                    StockListLayoutRefresher.Run(Me)
+                    LayoutPerformer.Invoke(Me)
 
                 End If
             End If
@@ -137,7 +137,7 @@ Partial Public Class frmStockMain
 
             Call InitializeGridColumns()
 
-            StockListLayoutRefresher.Run(Me)
+            LayoutPerformer.Invoke(Me)
         End If
 
     End Sub

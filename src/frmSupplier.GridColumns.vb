@@ -126,15 +126,15 @@ Partial Public Class frmSupplier
         masterView = BodyMasterView1
         ' Every font in this method takes its family from string 538, so changing that one entry
         ' changes all of them. Only this call and the next two also take a stored FontStyle.
-        Holder032.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140184), CType(ResourceReader.ReadInt32(140188), FontStyle)))
+        AppearanceFontSetter.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140184), CType(ResourceReader.ReadInt32(140188), FontStyle)))
         IndicatorWidthSetter.Invoke(masterView, ResourceReader.ReadInt32(140192))
         GridViewRowHeightSetter.Invoke(masterView, ResourceReader.ReadInt32(140196))
-        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140200), CType(ResourceReader.ReadInt32(140204), FontStyle)))
-        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140208), CType(ResourceReader.ReadInt32(140212), FontStyle)))
+        AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140200), CType(ResourceReader.ReadInt32(140204), FontStyle)))
+        AppearanceFontSetter.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140208), CType(ResourceReader.ReadInt32(140212), FontStyle)))
         ' This call and the next two pass only family and size, with no stored style.
-        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140216)))
-        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140220)))
-        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140224)))
+        AppearanceFontSetter.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140216)))
+        AppearanceFontSetter.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140220)))
+        AppearanceFontSetter.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(140224)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(masterView), ResourceReader.ReadInt32(140228) <> 0)
         ' The WordWrap value is cast without a range check, like the other enum casts here.
         WordWrapSetter.Invoke(TextOptionsReader.Invoke(RowAppearanceGetter.Invoke(InstanceHolder092.Invoke(masterView))), CType(ResourceReader.ReadInt32(140232), WordWrap))

@@ -24,11 +24,11 @@ Partial Class frmSupplier
         GridViewRowHeightSetter.Invoke(deletedView, ResourceReader.ReadInt32(139572))
         ' All fonts share the family from string 538. They differ only in the size read here and,
         ' for these two, the style.
-        Holder032.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139576), CType(ResourceReader.ReadInt32(139580), System.Drawing.FontStyle)))
-        Holder032.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139584), CType(ResourceReader.ReadInt32(139588), System.Drawing.FontStyle)))
-        Holder032.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139592)))
-        Holder032.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139596)))
-        Holder032.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139600)))
+        AppearanceFontSetter.Invoke(HeaderPanelAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139576), CType(ResourceReader.ReadInt32(139580), System.Drawing.FontStyle)))
+        AppearanceFontSetter.Invoke(FooterAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), FontFactory.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139584), CType(ResourceReader.ReadInt32(139588), System.Drawing.FontStyle)))
+        AppearanceFontSetter.Invoke(FocusedRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139592)))
+        AppearanceFontSetter.Invoke(SelectedRowAppearanceReader.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139596)))
+        AppearanceFontSetter.Invoke(GroupRowAppearanceGetter.Invoke(InstanceHolder092.Invoke(deletedView)), SharedHolder015.Create(StringTable2.GetString(538), ResourceReader.ReadSingle(139600)))
         RowIndicatorFlagSetter.Invoke(ProtectedSelfHolder123.Invoke(deletedView), ResourceReader.ReadInt32(139604) <> 0)
         ' CType to an enum does not range-check, so an out-of-range stored integer is passed
         ' through unchanged.

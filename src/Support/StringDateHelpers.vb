@@ -244,7 +244,7 @@ Namespace Global.Support
             Catch exception As Exception
                 ProjectErrorSetter.Invoke(exception)
                 texto = NothingHolder.Payload
-                ErrorClearer.Invoke()
+                ProjectErrorClearer.Execute()
             Finally
                 GarbageCollectionRunner.Invoke()
             End Try
@@ -306,7 +306,7 @@ Namespace Global.Support
                 partes = TextSplitter.Invoke(Numero_original, StringTable2.GetString(3425), ResourceReader.ReadInt32(145180), CType(ResourceReader.ReadInt32(145184), CompareMethod))
                 argumentos = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(145188))
                 argumentos(ResourceReader.ReadInt32(145192)) = ResourceReader.ReadInt32(145196)
-                entero = AmountToTextConverter.Invoke(ObjectToDoubleConverter.Invoke(LateIndexReader.Invoke(partes, argumentos, NameList.Names)))
+                entero = AmountToTextConverter.Invoke(ValueToDoubleConverter.Invoke(LateIndexReader.Invoke(partes, argumentos, NameList.Names)))
                 argumentos = ObjectArrayFactory.NewObjectArray(ResourceReader.ReadInt32(145200))
                 argumentos(ResourceReader.ReadInt32(145204)) = ResourceReader.ReadInt32(145208)
                 decimales = SharedHolder062.Invoke(LateIndexReader.Invoke(partes, argumentos, NameList.Names))
@@ -480,7 +480,7 @@ Namespace Global.Support
                 Catch exception As Exception
                     ProjectErrorSetter.Invoke(exception)
                     sw = ResourceReader.ReadInt32(145488) <> 0
-                    ErrorClearer.Invoke()
+                    ProjectErrorClearer.Execute()
                 End Try
             End If
             Return sw
@@ -494,7 +494,7 @@ Namespace Global.Support
             Catch ex As OutOfMemoryException
                 ProjectErrorSetter.Invoke(ex)
                 retval = ResourceReader.ReadInt32(145492) <> 0
-                ErrorClearer.Invoke()
+                ProjectErrorClearer.Execute()
                 Return retval
             End Try
             retval = ResourceReader.ReadInt32(145496) <> 0
