@@ -72,7 +72,7 @@ Option Explicit On
         Me.Barcode1.Height = 0.75!
         Me.Barcode1.Left = 0.0625!
         Me.Barcode1.Name = "Barcode1"
-        Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
+        Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.Code39
         Me.Barcode1.Text = "Barcode1"
         Me.Barcode1.Top = 2.1875!
         Me.Barcode1.Width = 3.625!

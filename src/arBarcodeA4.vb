@@ -80,11 +80,11 @@ Partial Public Class arBarcodeA4
         With frmBarcodeMain
             Select Case .BarcodeStyleComboBox.SelectedIndex
                 Case 0
-                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
+                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.Code39
                 Case 1
-                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
+                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.Code_128auto
                 Case 2
-                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.PostNet
+                    Me.Barcode1.Style = DataDynamics.ActiveReports.BarCodeStyle.EAN_13
             End Select
 
             Select Case .BarcodeBoxComboBox.SelectedIndex

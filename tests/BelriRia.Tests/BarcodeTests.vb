@@ -115,4 +115,18 @@ Public Class BarcodeTests
             Assert.Single(answers.Shown)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TheA4LabelsPrintAProductCodeBarcodeWhetherOrNotAStyleIsPicked()
+        _form.listBarcode.Rows.Add("8851234567890", "Green tea", "15.5", "1")
+        Dim unpicked As New arBarcodeA4()
+        unpicked.Run()
+        _form.BarcodeStyleComboBox.Items.AddRange(New Object() {"1", "2", "3"})
+        _form.BarcodeStyleComboBox.SelectedIndex = 2
+        Dim picked As New arBarcodeA4()
+        picked.Run()
+
+        Assert.Equal(DataDynamics.ActiveReports.BarCodeStyle.Code39, unpicked.Barcode1.Style)
+        Assert.Equal(DataDynamics.ActiveReports.BarCodeStyle.EAN_13, picked.Barcode1.Style)
+    End Sub
 End Class
