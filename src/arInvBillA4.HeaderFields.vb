@@ -226,7 +226,7 @@ Partial Public Class arInvBillA4
         ProtectedSelfHolder040.Invoke(TextBox15, DayHolder.Call(String.Empty, Holder045.Invoke(fre.txtInstObj)))
         ' There is no else here, so when this check fails TextBox27 keeps whatever text it already
         ' had.
-        If SlotHolder078.Call(PloverHolder.Invoke(fre.txtEventName), ResourceReader.ReadInt32(162636), ResourceReader.ReadInt32(162640) <> 0) Then
+        If SlotHolder078.Call(PloverHolder.Invoke(fre.txtInstAddr1), ResourceReader.ReadInt32(162636), ResourceReader.ReadInt32(162640) <> 0) Then
             ProtectedSelfHolder040.Invoke(TextBox27, Holder045.Invoke(fre.txtInstAddr1))
         End If
         ProtectedSelfHolder040.Invoke(TextBox46, DayHolder.Call(String.Empty, Holder045.Invoke(fre.txtInstRec)))
