@@ -68,9 +68,9 @@ Partial Public Class frmInvoiceDetail
 
 
                     End If
-                    ' Whichever branch ran, the gross value left in the cell is BillAmount x
-                    ' UnitPrice, unrounded. This replaces the amount written just above.
-                    .Item("col_GrossValue", e.RowIndex).Value = CDbl(.Item("col_BillAmount", e.RowIndex).Value) * CDbl(.Item("col_UnitPrice", e.RowIndex).Value)
+                    ' Whichever branch ran, the gross value left in the cell is the amount it
+                    ' worked out.
+                    .Item("col_GrossValue", e.RowIndex).Value = decAmount
                 End With
 
                 ' Rate-item mode returns here, so it never reaches the invoice-type branches or
@@ -147,8 +147,8 @@ Partial Public Class frmInvoiceDetail
                         .Item("col_TariffValuePercent", e.RowIndex).Value = decTariffValuePercent
 
                     End If
-                    ' The gross value is again left as BillAmount x UnitPrice, unrounded.
-                    .Item("col_GrossValue", e.RowIndex).Value = CDbl(.Item("col_BillAmount", e.RowIndex).Value) * CDbl(.Item("col_UnitPrice", e.RowIndex).Value)
+                    ' The gross value is again left as the amount the branch worked out.
+                    .Item("col_GrossValue", e.RowIndex).Value = decAmount
                 End With
             Else
                 Select Case e.ColumnIndex
@@ -237,9 +237,9 @@ Partial Public Class frmInvoiceDetail
                         CalcTax(e.RowIndex, decABillValue, decABillRate, .Item("col_AdditionalTax", e.RowIndex).Value, decPRBillValue, decPRBillRate)
 
                     End If
-                    ' This runs after CalcTax, so the gross cell ends as BillAmount x UnitPrice
-                    ' while TaxableAmt keeps the value set in the branch.
-                    .Item("col_GrossValue", e.RowIndex).Value = CDbl(.Item("col_BillAmount", e.RowIndex).Value) * CDbl(.Item("col_UnitPrice", e.RowIndex).Value)
+                    ' This runs after CalcTax, so the gross cell ends as the amount that
+                    ' TaxableAmt also holds.
+                    .Item("col_GrossValue", e.RowIndex).Value = decAmount
                 End With
             End If
 ' Totals are refreshed only for the two invoice-type branches and only when no early exit or error

@@ -69,15 +69,15 @@ Public Class InvoiceTests
         EndEdit(line, "col_Qty")
 
         ' Remaining 10 - 3 - 2 - 4; taxable 4 x 2.50; tax 10 x 2.50 at 10% plus 1; the gross cell
-        ' ends as the billed 10 x 2.50.
+        ' ends as the taxable amount.
         Assert.Equal(1.0, line.Cells("col_RemainingQty").Value)
         Assert.Equal(10.0, line.Cells("col_TaxableAmt").Value)
         Assert.Equal(3.5, line.Cells("col_TaxAmt").Value)
-        Assert.Equal(25.0, line.Cells("col_GrossValue").Value)
-        ' Net 15 + 25, less the discount of 5, plus 7% VAT on 35.
-        Assert.Equal("40.00", _invoice._netTotalTextBox.Text)
-        Assert.Equal("2.45", _invoice._vatTextBox.Text)
-        Assert.Equal("37.45", _invoice._grandTotalTextBox.Text)
+        Assert.Equal(10.0, line.Cells("col_GrossValue").Value)
+        ' Net 15 + 10, less the discount of 5, plus 7% VAT on 20.
+        Assert.Equal("25.00", _invoice._netTotalTextBox.Text)
+        Assert.Equal("1.40", _invoice._vatTextBox.Text)
+        Assert.Equal("21.40", _invoice._grandTotalTextBox.Text)
         Assert.Empty(_messages.Shown)
     End Sub
 
@@ -135,14 +135,14 @@ Public Class InvoiceTests
     End Sub
 
     <Theory>
-    <InlineData("col_GrossValue", "7.46", "10")>
-    <InlineData("col_TariffValuePercent", "7.5", "10")>
+    <InlineData("col_GrossValue", "7.46", "7.46")>
+    <InlineData("col_TariffValuePercent", "7.5", "7.5")>
     <InlineData("col_TariffValue", Nothing, "7.456")>
     <InlineData("col_Qty", Nothing, "7.456")>
     Public Sub WhatAnEditedCellLeavesInTheLine(column As String, taxable As String, grossAfter As String)
         ' An edited gross value is kept, rounded, as the taxable amount; an edited tariff percent
         ' resets it to quantity x price; a tariff value edit, or a line with no quantity, changes
-        ' nothing. Where the line is worked out, the gross cell ends as billed x price.
+        ' nothing. Where the line is worked out, the gross cell ends as the taxable amount.
         Dim line As DataGridViewRow = AddLine("col_UnitPrice", "2.5", "col_BillAmount", "4", "col_PrevAB", "0",
                                               "col_PrevRB", "0", "col_TaxPercent", "0", "col_GrossValue", "7.456")
         If column <> "col_Qty" Then line.Cells("col_Qty").Value = "3"
@@ -152,6 +152,25 @@ Public Class InvoiceTests
         Assert.Equal(taxable, If(line.Cells("col_TaxableAmt").Value Is Nothing, Nothing, CDbl(line.Cells("col_TaxableAmt").Value).ToString()))
         Assert.Equal(grossAfter, CDbl(line.Cells("col_GrossValue").Value).ToString())
         Assert.Empty(_messages.Shown)
+    End Sub
+
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub InRateItemAndExportModesAnEditedQuantityLeavesQuantityTimesPriceAsGross(rateItems As Boolean)
+        ' Rate-item mode, or an export EOU invoice picked in the bill type box.
+        If rateItems Then
+            GetType(frmInvoiceDetail).GetField("blnFromPayReceItemRates", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(_invoice, True)
+        Else
+            _invoice.cmbBillType.ValueMember = "Value"
+            _invoice.cmbBillType.DataSource = {New With {.Value = Common.Exportinvoice_EOU}}
+        End If
+        Dim line As DataGridViewRow = AddLine("col_Qty", "3", "col_UnitPrice", "2.5", "col_BillAmount", "4",
+                                              "col_PrevAB", "0", "col_PrevRB", "0", "col_TaxPercent", "0")
+
+        EndEdit(line, "col_Qty")
+
+        Assert.Equal(7.5, line.Cells("col_GrossValue").Value)
     End Sub
 
     <Fact>
