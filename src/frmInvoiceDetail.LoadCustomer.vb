@@ -11,7 +11,7 @@ Partial Public Class frmInvoiceDetail
         Support.TextResetter.Invoke(_telephoneTextBox)
         Support.TextResetter.Invoke(txtMobile)
 
-        Support.DatabaseModule.SqlText = Support.InstanceHolder095.Execute(Support.StringTable2.GetString(124561), invoiceNo, Support.StringTable2.GetString(90057))
+        Support.DatabaseModule.SqlText = Support.InstanceHolder095.Execute(Support.StringTable2.GetString(124561), "?", Support.StringTable2.GetString(90057))
 
         Dim reader As OleDb.OleDbDataReader = Nothing
         Dim line1, line2, line4, line3 As String
@@ -24,6 +24,7 @@ Partial Public Class frmInvoiceDetail
             End If
             Support.CommandConnectionSetter.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.Connection)
             Support.CommandTextSetter.Invoke(Support.DatabaseModule.Command, Support.DatabaseModule.SqlText)
+            Support.DatabaseModule.Command.Parameters.AddWithValue("?", invoiceNo)
             reader = Support.CommandReaderExecutor.Invoke(Support.DatabaseModule.Command)
             Do While Support.DataReaderAdvancer.Invoke(reader)
                 Support.SlotHolder075.Invoke(_invoiceIdTextBox, Support.SelfHolder134.Invoke(Support.Holder08.Invoke(reader, Support.StringTable2.GetString(14163))))

@@ -279,6 +279,15 @@ Public Class InvoiceTests
         Assert.Equal({"Error"}, _messages.Shown)
     End Sub
 
+    <Fact>
+    Public Sub TheChosenCustomerGoesToTheQueryAsAParameterNotIntoItsText()
+        GetType(frmInvoiceDetail).GetMethod("LoadInvoiceDetail", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(_invoice, New Object() {"O'Neil"})
+
+        ' The query's own text is hidden, so the database stops it with a message either way.
+        Assert.DoesNotContain("O'Neil", DatabaseModule.Command.CommandText)
+        Assert.Equal("O'Neil", DatabaseModule.Command.Parameters(0).Value)
+    End Sub
+
     Private Shared Sub KeyPress(ByVal box As Control, ByVal e As KeyPressEventArgs)
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {e})
     End Sub
