@@ -61,7 +61,7 @@ Partial Public Class frmInvoiceDetail
         ' The next number gets ZeroPadding in front, then only the rightmost bytLength characters
         ' are kept. If the stored setting is five characters long, the result is five characters,
         ' such as "00042" after the year.
-        Return strYear & Strings.Right(Resources.ZeroPadding() & CStr(_dataBase.ExecuteScalarSQL(DatabaseModule.SqlText)), bytLength)
+        Return strPrefix & strYear & Strings.Right(Resources.ZeroPadding() & CStr(_dataBase.ExecuteScalarSQL(DatabaseModule.SqlText)), bytLength)
     End Function
 
     Private Function GetStatusCode() As Byte
