@@ -133,7 +133,7 @@ Partial Public Class frmInvoiceDetail
             End If
 
             txtPONumber.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(113442))
-            _referenceDocTextBox.Text = I_dtbData.Rows(0)(StringTable2.GetString(11681))
+            _referenceDocTextBox.Text = "" & I_dtbData.Rows(0)(StringTable2.GetString(11681))
             _referenceDocTextBox.Tag = I_dtbData.Rows(0)(StringTable2.GetString(55438))
 
             ' Status is stored zero-based. Invoice type, sales rep and ship via are stored
