@@ -41,8 +41,8 @@ Partial Public Class arReceiptA4
                             Me.txtVatAmount.Text = Format(CDbl(.txtVatAmount.Text), StringTable2.GetString(9062))
                             Me.txtVatAmount.Text = Format(CDbl(.txtVatAmount.Text), StringTable2.GetString(9062))
                             Me.lblVatPercent.Text = StringTable2.GetString(295484) & .txtVatPercent.Text & StringTable2.GetString(10647)
-                            Me.txtDiscount.Text = Format(CDbl(.txtDiscount.Text), StringTable2.GetString(9062))
-                            Me.txtAdvance.Text = Format(CDbl(.txtAdvance.Text), StringTable2.GetString(9062))
+                            Me.txtDiscount.Text = Format(Val(.txtDiscount.Text), StringTable2.GetString(9062))
+                            Me.txtAdvance.Text = Format(Val(.txtAdvance.Text), StringTable2.GetString(9062))
                             ' The advance is subtracted only for the receipt type whose index
                             ' matches this stored value. Every other type leaves the advance out
                             ' of the balance.
@@ -63,9 +63,9 @@ Partial Public Class arReceiptA4
                             Me.txtBalance.Text = Format(CDbl(Me.txtTotalAmount.Text) - CDbl(Me.txtVatAmount.Text), StringTable2.GetString(9062))
                             Me.lblVatPercent.Text = StringTable2.GetString(295484) & .txtVatPercent.Text & StringTable2.GetString(10647)
                             Me.txtVatAmount.Text = Format(CDbl(.txtVatAmount.Text), StringTable2.GetString(9062))
-                            Me.txtDiscount.Text = Format(CDbl(.txtDiscount.Text), StringTable2.GetString(9062))
+                            Me.txtDiscount.Text = Format(Val(.txtDiscount.Text), StringTable2.GetString(9062))
                             Me.txtBalance.Text = Format(CDbl(.txtTotalAmount.Text) - CDbl(Me.txtVatAmount.Text) - CDbl(Me.txtDiscount.Text), StringTable2.GetString(9062))
-                            Me.txtAdvance.Text = Format(CDbl(._signMoneyTextBox.Text), StringTable2.GetString(9062))
+                            Me.txtAdvance.Text = Format(Val(._signMoneyTextBox.Text), StringTable2.GetString(9062))
                             If .cmbReceiptType.SelectedIndex = ResourceReader.ReadInt32(181816) Then
                                 Me.txtBalance.Text = Format(CDbl(.txtTotalAmount.Text) - CDbl(Me.txtVatAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtAdvance.Text), StringTable2.GetString(9062))
                             Else

@@ -41,13 +41,13 @@ Partial Public Class arReceiptA403
 
             rst = objInvoice.chkShowAmounts.Checked
             If rst Then
-                ' CDbl raises an exception when the form field holds empty or non-numeric text,
-                ' which stops the report start.
+                ' Val reads an amount box left empty on the form as zero, as the form itself
+                ' does when it totals and saves the invoice.
                 txtInvoiceAmount.Text = Format(CDbl(objInvoice.txtInvoiceAmount.Text), StringTable2.GetString(9062))
-                txtDeposit.Text = Format(CDbl(objInvoice.txtDeposit.Text), StringTable2.GetString(9062))
+                txtDeposit.Text = Format(Val(objInvoice.txtDeposit.Text), StringTable2.GetString(9062))
                 lblCurrency.Text = StringTable2.GetString(295484) & objInvoice.txtCurrency.Text & StringTable2.GetString(10647)
-                txtDiscount.Text = Format(CDbl(objInvoice.txtDiscount.Text), StringTable2.GetString(9062))
-                txtAdjustment.Text = Format(CDbl(objInvoice.txtAdjustment.Text), StringTable2.GetString(9062))
+                txtDiscount.Text = Format(Val(objInvoice.txtDiscount.Text), StringTable2.GetString(9062))
+                txtAdjustment.Text = Format(Val(objInvoice.txtAdjustment.Text), StringTable2.GetString(9062))
 
                 ' The adjustment is subtracted only for the receipt type matched here. For
                 ' example, invoice 1000, deposit 200, discount 50 and adjustment 30 give a balance
@@ -61,7 +61,7 @@ Partial Public Class arReceiptA403
                     txtBalance.Text = Format(CDbl(txtInvoiceAmount.Text) - CDbl(txtDeposit.Text) - CDbl(txtDiscount.Text), StringTable2.GetString(9062))
                 End If
 
-                txtAmountReceived.Text = Format(CDbl(objInvoice.txtAmountReceived.Text), StringTable2.GetString(9062))
+                txtAmountReceived.Text = Format(Val(objInvoice.txtAmountReceived.Text), StringTable2.GetString(9062))
                 ' CStr(CDbl(...)) turns the formatted text back into plain digits before
                 ' conversion. For example, a value of 1250.50 becomes "1250.5".
                 txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(txtAmountReceived.Text)))

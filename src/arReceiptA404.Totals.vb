@@ -38,13 +38,12 @@ Partial Public Class arReceiptA404
         Else
             FI = ReportContext.ActiveDocument.InvoiceDetail
             If FI.chkShowAmounts.Checked Then
-                ' CDbl throws on empty or non-numeric text, so every amount box on the detail
-                ' screen must hold a number when amounts are shown.
+                ' Val reads an amount box left empty on the detail screen as zero.
                 Me.txtINV_TOTAL.Text = Format(CDbl(FI.txtINV_TOTAL.Text), StringTable2.GetString(9062))
-                Me.txtAR_PAYMENT.Text = Format(CDbl(FI.txtAmountPaid.Text), StringTable2.GetString(9062))
+                Me.txtAR_PAYMENT.Text = Format(Val(FI.txtAmountPaid.Text), StringTable2.GetString(9062))
                 Me.txtCUS_NAME.Text = StringTable2.GetString(295484) & FI.txtCustomer.Text & StringTable2.GetString(10647)
-                Me.txtINV_DISCOUNT.Text = Format(CDbl(FI.txtINV_DISCOUNT.Text), StringTable2.GetString(9062))
-                Me.txtINV_CREDIT.Text = Format(CDbl(FI.txtCredit.Text), StringTable2.GetString(9062))
+                Me.txtINV_DISCOUNT.Text = Format(Val(FI.txtINV_DISCOUNT.Text), StringTable2.GetString(9062))
+                Me.txtINV_CREDIT.Text = Format(Val(FI.txtCredit.Text), StringTable2.GetString(9062))
                 ' For this payment type the credit is subtracted as well. Total 100, paid 30,
                 ' discount 5, credit 10 gives 55 here and 65 in the other branch.
                 If FI.cboPaymentType.SelectedIndex = ResourceReader.ReadInt32(197940) Then
@@ -55,7 +54,7 @@ Partial Public Class arReceiptA404
                 Else
                     Me.txtPaymentTotal_SUM.Text = Format(CDbl(FI.txtINV_TOTAL.Text) - CDbl(Me.txtAR_PAYMENT.Text) - CDbl(Me.txtINV_DISCOUNT.Text), StringTable2.GetString(9062))
                 End If
-                Me.txtCurrentDue.Text = Format(CDbl(FI.txtCurrentDue.Text), StringTable2.GetString(9062))
+                Me.txtCurrentDue.Text = Format(Val(FI.txtCurrentDue.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted current due, so any rounding done by the
                 ' format carries into the words.
                 Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(AmountInWords(CDbl(Me.txtCurrentDue.Text)))

@@ -36,11 +36,11 @@ Partial Public Class arReceiptNormal3
 
             If oFrm.chkShowAmounts.Checked Then
 
-                ' CDbl throws if the form's field is empty or not numeric.
+                ' Val reads an amount box left empty on the form as zero.
                 Me.txtTotalAmount.Text = Format(CDbl(oFrm.txtTotalAmount.Text), StringTable2.GetString(9062))
-                Me.txtDiscount.Text = Format(CDbl(oFrm.txtDiscount.Text), StringTable2.GetString(9062))
-                Me.txtDeposit.Text = Format(CDbl(oFrm.txtDeposit.Text), StringTable2.GetString(9062))
-                Me.txtInsurance.Text = Format(CDbl(oFrm.txtInsurance.Text), StringTable2.GetString(9062))
+                Me.txtDiscount.Text = Format(Val(oFrm.txtDiscount.Text), StringTable2.GetString(9062))
+                Me.txtDeposit.Text = Format(Val(oFrm.txtDeposit.Text), StringTable2.GetString(9062))
+                Me.txtInsurance.Text = Format(Val(oFrm.txtInsurance.Text), StringTable2.GetString(9062))
 
                 If oFrm.cboBalanceMode.SelectedIndex = ResourceReader.ReadInt32(233732) Then
                     Me.txtBalance.Text = Format(CDbl(oFrm.txtTotalAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtDeposit.Text) - CDbl(Me.txtInsurance.Text), StringTable2.GetString(9062))
@@ -48,7 +48,7 @@ Partial Public Class arReceiptNormal3
                     Me.txtBalance.Text = Format(CDbl(oFrm.txtTotalAmount.Text) - CDbl(Me.txtDiscount.Text) - CDbl(Me.txtDeposit.Text), StringTable2.GetString(9062))
                 End If
 
-                Me.txtAmountPaid.Text = Format(CDbl(oFrm._signMoneyTextBox.Text), StringTable2.GetString(9062))
+                Me.txtAmountPaid.Text = Format(Val(oFrm._signMoneyTextBox.Text), StringTable2.GetString(9062))
                 ' The words come from the formatted paid amount, so they follow the value as
                 ' printed.
                 Me.txtAmountInWords.Text = StringDateHelpers.ConvertCharacterSet(CStr(CDbl(Me.txtAmountPaid.Text)))

@@ -74,6 +74,50 @@ Public Class ReportTests
         Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
     End Sub
 
+    ''' <summary>Runs a report's handler as its section runs it; what stopped it, if anything.</summary>
+    Private Shared Function HandlerStop(ByVal report As Object, ByVal handler As String) As Exception
+        Dim stopped As Exception = Record.Exception(Sub() RunHandler(report, handler))
+        Return If(stopped Is Nothing, Nothing, stopped.InnerException)
+    End Function
+
+    ''' <summary>A new invoice window as the receipts read it, its default instance.</summary>
+    Private Shared Function NewInvoice() As frmInvoiceDetail
+        Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
+        Return Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail
+    End Function
+
+    ''' <summary>A report's text box by its name.</summary>
+    Private Shared Function Box(ByVal report As Object, ByVal name As String) As DataDynamics.ActiveReports.TextBox
+        Return report.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(report)
+    End Function
+
+    ''' <summary>
+    ''' The receipts with amounts shown, for an invoice whose discount, deposit, adjustment, paid and
+    ''' credit boxes are left empty: each reads them as zero and goes on to its balance.
+    ''' </summary>
+    <Theory>
+    <InlineData(GetType(arReceiptA403), "ReportStart", "txtReference", "txtBalance")>
+    <InlineData(GetType(arReceiptA4), "OnPageFooterFormat", "txtReceiptId", "txtBalance")>
+    <InlineData(GetType(arReceiptA404), "FillReceiptFields", "txtINV_NUMBER", "txtPaymentTotal_SUM")>
+    <InlineData(GetType(arReceiptNormal3), "OnPageHeaderFormat", "txtReceiptNo", "txtBalance")>
+    Public Sub ReceiptReadsEmptyAmountBoxesAsZero(layout As Type, handler As String, numberField As String, balanceField As String)
+        Dim invoice As frmInvoiceDetail = NewInvoice()
+        invoice._chkPrintMoney.Checked = True
+        invoice.cmbVatType.Items.Add("VAT")
+        invoice.cmbVatType.SelectedIndex = 0
+        invoice._grandTotalTextBox.Text = "1000.00"
+        invoice._vatTextBox.Text = "0.00"
+        invoice._netTotalTextBox.Text = "1000.00"
+        Dim receipt As Object = Activator.CreateInstance(layout)
+        Box(receipt, numberField).Text = "7"
+
+        Dim stopped As Exception = HandlerStop(receipt, handler)
+
+        Assert.IsNotType(Of InvalidCastException)(stopped)
+        Assert.Equal("1000", Box(receipt, balanceField).Text)
+        Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
+    End Sub
+
     Private Shared Function CountOf(ByVal text As String, ByVal part As String) As Integer
         Return (text.Length - text.Replace(part, "").Length) \ part.Length
     End Function
