@@ -118,6 +118,27 @@ Public Class ReportTests
         Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
     End Sub
 
+    <Fact>
+    Public Sub ReceiptWithTheFirstVatTypePrintsTheInvoiceTotal()
+        Dim invoice As frmInvoiceDetail = NewInvoice()
+        invoice._chkPrintMoney.Checked = True
+        invoice.cmbVatType.Items.Add("VAT")
+        invoice.cmbVatType.SelectedIndex = 0
+        invoice._grandTotalTextBox.Text = "1150.00"
+        invoice._vatTextBox.Text = "150.00"
+        invoice._netTotalTextBox.Text = "1000.00"
+        invoice._discountTextBox.Text = "0.00"
+        invoice._signMoneyTextBox.Text = "0.00"
+        Dim receipt As New arReceiptA4()
+        receipt.txtReceiptId.Text = "7"
+
+        HandlerStop(receipt, "OnPageFooterFormat")
+
+        Assert.Equal("1150", receipt.txtTotalAmount.Text)
+        Assert.Equal("1000", receipt.txtNetAmount.Text)
+        Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
+    End Sub
+
     Private Shared Function CountOf(ByVal text As String, ByVal part As String) As Integer
         Return (text.Length - text.Replace(part, "").Length) \ part.Length
     End Function
