@@ -310,7 +310,7 @@ Partial Public Class arReceiptA405
         ProtectedSelfHolder040.Invoke(Me.txtTerms, DayHolder.Call("", Holder045.Invoke(frmMaster.cboTerms)))
         blnResult = SlotHolder078.Call(PloverHolder.Invoke(frmMaster.txtInvoiceNo), ResourceReader.ReadInt32(201744), ResourceReader.ReadInt32(201748) <> 0)
         If blnResult Then
-            ProtectedSelfHolder040.Invoke(Me.txtSalesman, Holder045.Invoke(frmMaster.txtAddressBlock))
+            ProtectedSelfHolder040.Invoke(Me.txtSalesman, Holder045.Invoke(frmMaster.txtEmployeeName))
         End If
         ProtectedSelfHolder040.Invoke(Me.txtShipTo, DayHolder.Call("", Holder045.Invoke(frmMaster.txtShipToAddress)))
         ProtectedSelfHolder040.Invoke(Me.txtRemarks, DayHolder.Call("", Holder045.Invoke(frmMaster.txtRemarksEntry)))
