@@ -257,8 +257,8 @@ Partial Public Class arReceiptNormal
         ProtectedSelfHolder040.Invoke(txtPurpose, DayHolder.Run("", Holder045.Invoke(invoiceForm.txtPurposeText)))
 
         'payment details
-        condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm.txtReceiptNumber), ResourceReader.ReadInt32(225992), ResourceReader.ReadInt32(225996) <> 0)
-        ' txtPaymentDetails is set from txtPaymentMethod only when the test on txtReceiptNumber
+        condition = SlotHolder078.Run(PloverHolder.Invoke(invoiceForm.txtPaymentMethod), ResourceReader.ReadInt32(225992), ResourceReader.ReadInt32(225996) <> 0)
+        ' txtPaymentDetails is set from txtPaymentMethod only when the test on txtPaymentMethod
         ' passes. Every branch below reads txtPaymentDetails back and appends to it. When this
         ' line is skipped, they build on whatever text the field already held.
         If condition Then ProtectedSelfHolder040.Invoke(txtPaymentDetails, Holder045.Invoke(invoiceForm.txtPaymentMethod))
