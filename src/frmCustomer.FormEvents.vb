@@ -19,9 +19,7 @@ Partial Public Class frmCustomer
             ChangeKeyPressEventArguments(e, False)
         End If
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            ' A Backspace is sent to the focused control with SendKeys.
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsWeekendDay(Asc(e.KeyChar)))
         End If

@@ -80,6 +80,11 @@ Public Class CustomerTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BackspaceInThePreviousBalanceBoxReachesTheBox()
+        Assert.False(WindowActions.KeyPress(_form.txtPrevBalance, ControlChars.Back).Handled)
+    End Sub
+
     <Theory>
     <InlineData(True, 0, "Springfield", "IL", "12 Main St, Springfield, IL 62701")>
     <InlineData(True, 0, "", "IL", "12 Main St, IL 62701")>
