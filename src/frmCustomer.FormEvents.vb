@@ -66,8 +66,7 @@ Partial Public Class frmCustomer
 
     Private Sub NumberField1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsWeekendDay(Asc(e.KeyChar)))
         End If
@@ -75,8 +74,7 @@ Partial Public Class frmCustomer
 
     Private Sub NumberField2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsWeekendDay(Asc(e.KeyChar)))
         End If
@@ -84,8 +82,7 @@ Partial Public Class frmCustomer
 
     Private Sub NumberField3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsWeekendDay(Asc(e.KeyChar)))
         End If
@@ -93,8 +90,7 @@ Partial Public Class frmCustomer
 
     Private Sub NumberField4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsWeekendDay(Asc(e.KeyChar)))
         End If
@@ -102,8 +98,7 @@ Partial Public Class frmCustomer
 
     Private Sub SignedNumberField_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsSignedDigitCode(Asc(e.KeyChar)))
         End If
@@ -111,8 +106,7 @@ Partial Public Class frmCustomer
 
     Private Sub NumberField5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsWeekendDay(Asc(e.KeyChar)))
         End If
@@ -120,8 +114,7 @@ Partial Public Class frmCustomer
 
     Private Sub NumberField6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsWeekendDay(Asc(e.KeyChar)))
         End If
@@ -129,8 +122,7 @@ Partial Public Class frmCustomer
 
     Private Sub NumberField7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Asc(e.KeyChar) = Asc(vbBack) Then
-            ChangeKeyPressEventArguments(e, True)
-            SendKeys.Send(vbBack)
+            ChangeKeyPressEventArguments(e, False)
         Else
             ChangeKeyPressEventArguments(e, StringDateHelpers.IsWeekendDay(Asc(e.KeyChar)))
         End If

@@ -85,6 +85,15 @@ Public Class CustomerTests
         Assert.False(WindowActions.KeyPress(_form.txtPrevBalance, ControlChars.Back).Handled)
     End Sub
 
+    <Fact>
+    Public Sub BackspaceInTheNumberFieldsReachesTheField()
+        For Each name As String In {"NumberField1", "NumberField2", "NumberField3", "NumberField4", "SignedNumberField", "NumberField5", "NumberField6", "NumberField7"}
+            Dim e As New KeyPressEventArgs(ControlChars.Back)
+            GetType(frmCustomer).GetMethod(name & "_KeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(_form, New Object() {_form.txtPrevBalance, e})
+            Assert.False(e.Handled, name)
+        Next
+    End Sub
+
     <Theory>
     <InlineData(True, 0, "Springfield", "IL", "12 Main St, Springfield, IL 62701")>
     <InlineData(True, 0, "", "IL", "12 Main St, IL 62701")>
