@@ -85,9 +85,8 @@ Partial Public Class frmProduct
                 Exit Sub
             End If
             MyImg = System.Drawing.Image.FromFile(_currentPicturePath)
-            ' The image is rejected only when both the width and the height exceed their limits;
-            ' exceeding one alone is accepted.
-            If MyImg.Width > Support.ResourceReader.ReadInt32(91880) And MyImg.Height > Support.ResourceReader.ReadInt32(91884) Then
+            ' The image is rejected when either the width or the height exceeds its limit.
+            If MyImg.Width > Support.ResourceReader.ReadInt32(91880) Or MyImg.Height > Support.ResourceReader.ReadInt32(91884) Then
                 Arg = Support.StringArrayFactory.CreateStringArray(Support.ResourceReader.ReadInt32(91888))
 
                 Arg(Support.ResourceReader.ReadInt32(91892)) = Support.StringTable2.GetString(63292)
