@@ -455,4 +455,23 @@ Public Class SetupTests
             Assert.True(window.chkDetail2.Checked)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Backup's path boxes, Browse buttons, Backup and Close are the front controls where they stand.
+    ''' </summary>
+    <Fact>
+    Public Sub BackupWindowShowsItsBoxesAndButtonsInFront()
+        DatabaseModule.LabelText = NewFile("Billxpress.mdb", {7})
+        Using window As New frmBackupDB()
+            ClosingDialogs(Sub() window.Show())
+            For Each shown As Control In {window.SourceFileTextBox, window.DestFileTextBox, window.BrowseSourceButton, window.BrowseDestButton, window.BackupButton, window.CloseButton}
+                Dim spot As Drawing.Point = shown.PointToScreen(New Drawing.Point(shown.Width \ 2, shown.Height \ 2))
+                Dim front As Control = window
+                Do While front.GetChildAtPoint(front.PointToClient(spot)) IsNot Nothing
+                    front = front.GetChildAtPoint(front.PointToClient(spot))
+                Loop
+                Assert.Same(shown, front)
+            Next
+        End Using
+    End Sub
 End Class
