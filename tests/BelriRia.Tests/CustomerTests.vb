@@ -81,12 +81,8 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
-    Public Sub BackspaceInThePreviousBalanceBoxReachesTheBox()
+    Public Sub BackspaceInThePreviousBalanceBoxAndTheNumberFieldsReachesTheField()
         Assert.False(WindowActions.KeyPress(_form.txtPrevBalance, ControlChars.Back).Handled)
-    End Sub
-
-    <Fact>
-    Public Sub BackspaceInTheNumberFieldsReachesTheField()
         For Each name As String In {"NumberField1", "NumberField2", "NumberField3", "NumberField4", "SignedNumberField", "NumberField5", "NumberField6", "NumberField7"}
             Dim e As New KeyPressEventArgs(ControlChars.Back)
             GetType(frmCustomer).GetMethod(name & "_KeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(_form, New Object() {_form.txtPrevBalance, e})
