@@ -80,10 +80,20 @@ Public Class ReportTests
         Return If(stopped Is Nothing, Nothing, stopped.InnerException)
     End Function
 
-    ''' <summary>A new invoice window as the receipts read it, its default instance.</summary>
-    Private Shared Function NewInvoice() As frmInvoiceDetail
+    ''' <summary>
+    ''' A new invoice window as the receipts read it, its default instance, with amounts shown, the
+    ''' first VAT type and the given totals.
+    ''' </summary>
+    Private Shared Function NewInvoice(ByVal total As String, ByVal vat As String, ByVal net As String) As frmInvoiceDetail
         Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
-        Return Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail
+        Dim invoice As frmInvoiceDetail = Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail
+        invoice._chkPrintMoney.Checked = True
+        invoice.cmbVatType.Items.Add("VAT")
+        invoice.cmbVatType.SelectedIndex = 0
+        invoice._grandTotalTextBox.Text = total
+        invoice._vatTextBox.Text = vat
+        invoice._netTotalTextBox.Text = net
+        Return invoice
     End Function
 
     ''' <summary>A report's text box by its name.</summary>
@@ -101,13 +111,7 @@ Public Class ReportTests
     <InlineData(GetType(arReceiptA404), "FillReceiptFields", "txtINV_NUMBER", "txtPaymentTotal_SUM")>
     <InlineData(GetType(arReceiptNormal3), "OnPageHeaderFormat", "txtReceiptNo", "txtBalance")>
     Public Sub ReceiptReadsEmptyAmountBoxesAsZero(layout As Type, handler As String, numberField As String, balanceField As String)
-        Dim invoice As frmInvoiceDetail = NewInvoice()
-        invoice._chkPrintMoney.Checked = True
-        invoice.cmbVatType.Items.Add("VAT")
-        invoice.cmbVatType.SelectedIndex = 0
-        invoice._grandTotalTextBox.Text = "1000.00"
-        invoice._vatTextBox.Text = "0.00"
-        invoice._netTotalTextBox.Text = "1000.00"
+        NewInvoice("1000.00", "0.00", "1000.00")
         Dim receipt As Object = Activator.CreateInstance(layout)
         Box(receipt, numberField).Text = "7"
 
@@ -120,13 +124,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub ReceiptWithTheFirstVatTypePrintsTheInvoiceTotal()
-        Dim invoice As frmInvoiceDetail = NewInvoice()
-        invoice._chkPrintMoney.Checked = True
-        invoice.cmbVatType.Items.Add("VAT")
-        invoice.cmbVatType.SelectedIndex = 0
-        invoice._grandTotalTextBox.Text = "1150.00"
-        invoice._vatTextBox.Text = "150.00"
-        invoice._netTotalTextBox.Text = "1000.00"
+        Dim invoice As frmInvoiceDetail = NewInvoice("1150.00", "150.00", "1000.00")
         invoice._discountTextBox.Text = "0.00"
         invoice._signMoneyTextBox.Text = "0.00"
         Dim receipt As New arReceiptA4()
