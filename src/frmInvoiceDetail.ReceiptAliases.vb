@@ -589,12 +589,6 @@ Partial Public Class frmInvoiceDetail
         End Get
     End Property
 
-    Friend ReadOnly Property txtAddressBlock As System.Windows.Forms.TextBox
-        Get
-            Return _addressTextBox
-        End Get
-    End Property
-
     Friend ReadOnly Property txtAmountDue As System.Windows.Forms.ComboBox
         Get
             Return txtRemainPayment
