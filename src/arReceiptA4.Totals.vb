@@ -57,7 +57,7 @@ Partial Public Class arReceiptA4
                             End If
                             Me.txtNetAmount.Text = Format(CDbl(.txtNetAmount.Text), StringTable2.GetString(9062))
                             Me.txtTotalAmount.Text = Format(CDbl(.txtTotalAmount.Text), StringTable2.GetString(9062))
-                        Case 2, 3, 4
+                        Case 1, 2, 3, 4
                             Me.txtTotalAmount.Text = Format(CDbl(._grandTotalTextBox.Text), StringTable2.GetString(9062))
                             Me.txtVatAmount.Text = Format(CDbl(.txtVatAmount.Text), StringTable2.GetString(9062))
                             Me.txtBalance.Text = Format(CDbl(Me.txtTotalAmount.Text) - CDbl(Me.txtVatAmount.Text), StringTable2.GetString(9062))

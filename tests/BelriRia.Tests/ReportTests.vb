@@ -137,6 +137,20 @@ Public Class ReportTests
         Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
     End Sub
 
+    <Fact>
+    Public Sub ReceiptWithTheSecondVatTypePrintsTheInvoiceAmounts()
+        Dim invoice As frmInvoiceDetail = NewInvoice("1150.00", "150.00", "1000.00")
+        invoice.cmbVatType.Items.Add("VAT included")
+        invoice.cmbVatType.SelectedIndex = 1
+        Dim receipt As New arReceiptA4()
+        receipt.txtReceiptId.Text = "7"
+
+        Assert.IsNotType(Of InvalidCastException)(HandlerStop(receipt, "OnPageFooterFormat"))
+        Assert.Equal("1150", receipt.txtTotalAmount.Text)
+        Assert.Equal("1000", receipt.txtNetAmount.Text)
+        Global.BelriRia.My.MyProject.Forms.frmInvoiceDetail = Nothing
+    End Sub
+
     Private Shared Function CountOf(ByVal text As String, ByVal part As String) As Integer
         Return (text.Length - text.Replace(part, "").Length) \ part.Length
     End Function
