@@ -276,6 +276,23 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
+    ''' Backup with no database, at two starts whose Dbsource.ini names none: the settings file that the
+    ''' first left empty gives the second the same warning, and the window stays open.
+    ''' </summary>
+    <Fact>
+    Public Sub BackupWithNoDatabaseWarnsAgainAtTheNextStartAndStaysOpen()
+        For Each start As Integer In {1, 2}
+            ' Each start reads the empty Source= of Dbsource.ini into the path the program holds.
+            DatabaseModule.LabelText = ""
+            Using window As New frmBackupDB()
+                Assert.Equal({"Database backup"}, ClosingDialogs(AddressOf window.Show))
+                Assert.True(window.Visible)
+            End Using
+        Next
+        Assert.Equal("", File.ReadAllText(_bak))
+    End Sub
+
+    ''' <summary>
     ''' Setup, Compact (Yes to its question): the database that the program holds, chosen in the
     ''' window as Browse hands it on this system, is written back smaller with its rows, under its
     ''' own name in its own folder.
