@@ -29,11 +29,11 @@ Partial Public Class frmReceivedDetail
     End Sub
 
     Private Sub ShowReceivedSummary(sender As Object, e As EventArgs) Handles dtpDateInvoice.ValueChanged
-        lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(CurrencyTextBoxX11.Value, CurrencyTextBoxX11.Value)
+        lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(CurrencyTextBoxX11.Value, dtpDateReceived.Value)
     End Sub
 
     Private Sub ShowReceivedSummaryCurrency(sender As Object, e As EventArgs)
-        lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(CDate(CurrencyTextBoxX11.Text), CDate(CurrencyTextBoxX11.Text))
+        lblStaticTaxableP.Text = StringDateHelpers.FormatDayDifference(CDate(CurrencyTextBoxX11.Text), CDate(dtpDateReceived.Text))
     End Sub
 
     Private Sub UpdateSelectionState(sender As Object, e As EventArgs)

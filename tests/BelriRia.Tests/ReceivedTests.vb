@@ -59,10 +59,12 @@ Public Class ReceivedTests
         WindowActions.Click(list.Toolbar, list.InsertItem)
         Dim entry As frmReceivedDetail = EntryWindows().Single()
 
-        entry.dtpDateInvoice.Value = entry.dtpDateInvoice.Value.AddDays(3)
+        entry.dtpDateReceived.Value = Today.AddDays(3)
+        entry.dtpDateInvoice.Value = Today
 
-        ' The count runs from the invoice date to itself; the words around it are hidden texts.
-        Assert.Contains("0", entry.lblStaticTaxableP.Text)
+        ' The count runs from the invoice date to the received date; the words around it are
+        ' hidden texts.
+        Assert.Contains("3", entry.lblStaticTaxableP.Text)
     End Sub
 
     <Fact>
