@@ -130,8 +130,8 @@ Public Class clsComboBoxData
         DatabaseModule.DataSet = New DataSet
         DatabaseModule.Adapter.Fill(DatabaseModule.DataSet)
         Dim myDatatable As DataTable = DatabaseModule.DataSet.Tables(0)
-        ' Only the first row is used, and an empty result throws here because nothing catches it.
-        cmbCtrl.Text = "" & myDatatable.Rows(0)(strFieldName).ToString()
+        ' Only the first row is used; a query that matches no rows leaves the text as it was.
+        If myDatatable.Rows.Count > 0 Then cmbCtrl.Text = "" & myDatatable.Rows(0)(strFieldName).ToString()
         myDatatable = Nothing
 
         DatabaseModule.Adapter.Dispose()

@@ -52,6 +52,16 @@ Public Class ProductTests
     End Sub
 
     <Fact>
+    Public Sub ABrandQueryThatMatchesNoProductLeavesTheBrandBoxAsItWas()
+        Dim lists As New clsComboBoxData()
+        _window.cmbBrand.Text = ""
+
+        lists.FillCmbMaster(_window.cmbBrand, "SELECT P_Name FROM tblProduct WHERE P_ID = 3", "P_Name")
+
+        Assert.Equal("", _window.cmbBrand.Text)
+    End Sub
+
+    <Fact>
     Public Sub PriceBoxTakesOneSignedDecimalNumber()
         Dim rejected = Function(key As Char) WindowActions.KeyPress(_window.txtPMPP, key).Handled
         _window.txtPMPP.Text = "12.5"
