@@ -125,7 +125,7 @@ Partial Public Class frmProduct
             If (File.Exists(_imagePath & Trim(PicName))) Then
                 _imageStream = File.OpenRead(_imagePath & Trim(PicName))
                 img = System.Drawing.Image.FromStream(_imageStream)
-                Me.pic.Image = img
+                Me.pic.Image = New System.Drawing.Bitmap(img)
                 ' Both paths point at the stored file, so a rejected browse keeps this picture's
                 ' path.
                 _pendingFilePath = _imagePath & Trim(PicName)
@@ -133,7 +133,7 @@ Partial Public Class frmProduct
             Else
                 _imageStream = File.OpenRead(_imagePath & Support.StringTable2.GetString(199496))
                 img = System.Drawing.Image.FromStream(_imageStream)
-                Me.pic.Image = img
+                Me.pic.Image = New System.Drawing.Bitmap(img)
                 ' Both paths are emptied with the placeholder shown, so a later clear does nothing
                 ' and a rejected browse falls back to empty.
                 _pendingFilePath = ""
@@ -142,12 +142,13 @@ Partial Public Class frmProduct
         Else
             _imageStream = File.OpenRead(_imagePath & Support.StringTable2.GetString(199496))
             img = System.Drawing.Image.FromStream(_imageStream)
-            Me.pic.Image = img
+            Me.pic.Image = New System.Drawing.Bitmap(img)
             _pendingFilePath = ""
             _currentPicturePath = ""
         End If
         ' Every branch above opens a stream, so this close always has one to act on.
         _imageStream.Close()
+        img.Dispose()
     End Sub
 
 End Class
