@@ -33,7 +33,7 @@ Partial Public Class frmCustomer
         End If
     End Sub
 
-    Private Sub frmCustomer_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmCustomer_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         DatabaseModule.Caption = "Customer Group"
         frmCustomerGroup = My.Forms.frmManageDetail
         frmCustomerGroup.ShowDialog()

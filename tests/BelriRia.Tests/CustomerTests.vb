@@ -29,7 +29,7 @@ Public Class CustomerTests
 
     ''' <summary>
     ''' The customer window as the main window's Customer item opens it; the customer group list
-    ''' that its activation shows is closed as the user would.
+    ''' that it shows when it first appears is closed as the user would.
     ''' </summary>
     Friend Shared Function OpenedCustomerWindow(ByVal main As frmMain) As frmCustomer
         Dim window As frmCustomer = Global.BelriRia.My.MyProject.Forms.frmCustomer
@@ -38,6 +38,19 @@ Public Class CustomerTests
         End Using
         Return window
     End Function
+
+    <Fact>
+    Public Sub TheGroupListDoesNotOpenAgainWhenTheWindowIsActivatedAgain()
+        Dim main As frmMain = WindowActions.ShownMain(_path)
+        OpenedCustomerWindow(main)
+
+        ' The supplier window comes in front, and closing it makes the customer window active again.
+        Using answers As New ModalAnswers()
+            WindowActions.Click(main.RibbonBar1, main.itemSupplier)
+            Application.OpenForms.OfType(Of frmSupplier)().Single().Close()
+            Assert.DoesNotContain("frmManageDetail", answers.Shown)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub ApplyAddsANewCustomerOnceAndTheNextApplyUpdatesThatRow()
