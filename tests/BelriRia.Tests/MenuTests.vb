@@ -19,7 +19,7 @@ Public Class MenuTests
             ' is the user's click.
             Dim strip As ToolStrip = main.RibbonBar1.Controls.OfType(Of ToolStrip)().First()
             Dim button As ToolStripItem = strip.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = main.itemCustomer.Text)
-            ' Its activation shows the customer group list, which the user closes.
+            ' Its first showing shows the customer group list, which the user closes.
             Using New ModalAnswers()
                 button.PerformClick()
             End Using
