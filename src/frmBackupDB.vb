@@ -104,7 +104,8 @@ Public Class frmBackupDB
             If Dir(sFileDest, FileAttribute.Normal) = "" AndAlso File.Exists(DatabaseModule.LabelText) Then File.Create(sFileDest).Close()
             If Dir(sFileDest, FileAttribute.Normal) <> "" Then
                 mFile.Load(sFileDest, False)
-                ' A database path already held in LabelText takes priority over the settings file; an empty file holds none.
+                ' A database path already held in LabelText takes priority over the settings file;
+                ' an empty file holds none.
                 If DatabaseModule.LabelText = "" AndAlso mFile.GetSection(MC_DBConnection) IsNot Nothing Then
                     DatabaseModule.LabelText = mFile.GetSection(MC_DBConnection).GetKey(MC_DatabaseFileName).Value
                     SourceFileTextBox.Text = DatabaseModule.LabelText
